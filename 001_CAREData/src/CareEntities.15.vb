@@ -1,0 +1,4 @@
+Imports System.Data.Entity.Core.Objects
+
+Partial Public Class CareEntities
+End Class

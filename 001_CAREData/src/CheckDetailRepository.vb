@@ -1,0 +1,3 @@
+Public Class CheckDetailRepository
+
+End Class

@@ -1,0 +1,29 @@
+Imports CAREData.ModelValidation
+Imports CAREData.ModelValidation.Validations
+Public Class ProviderPaymentRMRAlertValidator
+    Inherits ValidatorBase
+    Implements ICustomEntityValidator(Of Model.ProviderPaymentRMRAlert)
+
+    Private repository As ProviderPaymentRMRAlertRepository
+    Private ProviderPaymentRMRAlert As Model.ProviderPaymentRMRAlert
+
+    Public Sub New(ByRef repository As ProviderPaymentRMRAlertRepository)
+        Me.IsValid = True
+        Me.Validations = New List(Of ValidationBase)
+        Me.repository = repository
+
+    End Sub
+
+    Public Function Validate(ByRef needstatusToValidate As Model.ProviderPaymentRMRAlert) As Boolean Implements ICustomEntityValidator(Of Model.ProviderPaymentRMRAlert).Validate
+        Me.ProviderPaymentRMRAlert = needstatusToValidate
+
+        For Each v In Me.Validations
+
+            If v.Validate(Me.ProviderPaymentRMRAlert) = False Then
+                Me.IsValid = False
+            End If
+        Next
+
+        Return Me.IsValid
+    End Function
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Plain ID and text pair with no behaviour or validation.
+''' </summary>
+Public Class ScheduleDay
+    Public Property ID As Integer
+    Public Property Text As String
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ACF700Report
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,10 @@
+Partial Class AttendanceFiscal_DORTANOR_Report_Detail
+	Inherits GrapeCity.ActiveReports.SectionReport
+
+	Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+	Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+	Private WithEvents Group1_Header As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+	Private WithEvents Group1_Footer As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+	Private WithEvents Group2_Header As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+	Private WithEvents Group2_Footer As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+End Class

@@ -1,0 +1,57 @@
+Partial Public Class AttendanceSheetReport_Calendar
+	Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents Box313 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box314 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box315 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box316 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box317 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box318 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box319 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box320 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box321 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box322 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box323 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box324 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box325 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box326 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box327 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box328 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box329 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box330 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box331 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box332 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box333 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box334 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box335 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box336 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box337 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box338 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box339 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box340 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box341 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box342 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box343 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box344 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box345 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box346 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box347 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box348 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box349 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box350 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents Box351 As GrapeCity.ActiveReports.SectionReportModel.Shape
+	Friend WithEvents txtAgency As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtAgencyCityStZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents lblTitle As GrapeCity.ActiveReports.SectionReportModel.Label
+	Friend WithEvents lblPeriod As GrapeCity.ActiveReports.SectionReportModel.Label
+	Friend WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Friend WithEvents txtPeriodStart As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtPeriodStop As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents GroupHeader1 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+	Friend WithEvents txtProviderNameSlip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtProviderAddressSlip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Friend WithEvents txtProviderCityStateZipSlip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+End Class

@@ -1,0 +1,80 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
+    Inherits GrapeCity.ActiveReports.SectionReport
+    Private WithEvents chkConcurrentCare As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents chkAbsenceCharge As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents chkMemo As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents chkFamilyFee As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents TimeSheetIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents AttendanceSheetIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents txtDiv2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line31 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line33 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line34 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line35 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line36 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line37 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line38 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lblWeek_1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblWeek_31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line_1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line_21 As GrapeCity.ActiveReports.SectionReportModel.Line
+End Class

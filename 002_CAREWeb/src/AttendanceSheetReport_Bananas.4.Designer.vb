@@ -1,0 +1,83 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+
+Partial Public Class AttendanceSheetReport_Bananas
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Line506 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line529 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box530 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Text573 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text574 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text581 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label582 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text584 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label585 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box593 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line594 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label600 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label601 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line603 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line604 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label607 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label608 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label612 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line620 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line622 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line626 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label670 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text671 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text672 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label674 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label675 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text690 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text692 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label693 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line695 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Text532 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text533 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line537 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line538 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label539 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label541 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label557 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label558 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label634 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label635 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label636 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label637 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label638 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label639 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label640 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label641 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line642 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line643 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line644 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line645 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line646 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line647 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line648 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line649 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label650 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label651 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label652 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label653 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label654 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label658 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label659 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label660 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line661 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line662 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line663 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line664 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box665 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label669 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text86 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label676 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label677 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line678 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line679 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label680 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label683 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label684 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

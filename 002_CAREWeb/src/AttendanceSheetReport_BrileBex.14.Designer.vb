@@ -1,0 +1,4 @@
+Partial Public Class AttendanceSheetReport_BrileBex
+  Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

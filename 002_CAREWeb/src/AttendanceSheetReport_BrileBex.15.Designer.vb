@@ -1,0 +1,4 @@
+Partial Class AttendanceSheetReport_BrileBex
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

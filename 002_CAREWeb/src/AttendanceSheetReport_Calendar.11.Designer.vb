@@ -1,0 +1,4 @@
+Partial Class AttendanceSheetReport_Calendar
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class AttendanceSheetReport_DORVAVAN
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,13 @@
+Partial Public Class AttendanceSheetReport_LanneNia
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+End Class

@@ -1,0 +1,81 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+
+Partial Public Class AttendanceSheetReport_Lordavel
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents ScheduleMonthHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ScheduleMonthFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents txtReceivedBy As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text579 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text575 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text442 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text446 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text447 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text448 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text449 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text450 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text451 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text452 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text453 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text454 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text455 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text456 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text457 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text458 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text459 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text460 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text461 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text462 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text463 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label464 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label465 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label466 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label467 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label468 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label469 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label470 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text471 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label472 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label474 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line476 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line477 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box478 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box479 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label480 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label481 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line482 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label483 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label484 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line485 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label486 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label487 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text488 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text489 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text492 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label493 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label494 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text495 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label496 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label497 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line498 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line499 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line500 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line501 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line502 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line503 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line504 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line505 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line506 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line529 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box530 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Text573 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text574 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text581 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label582 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line583 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Text584 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label585 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label670 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text671 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class

@@ -1,0 +1,83 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class AttendanceSheetReport_OBLATIX
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Text574 As TextBox
+    Private WithEvents Line583 As Line
+    Private WithEvents Text584 As TextBox
+    Private WithEvents Label585 As Label
+    Private WithEvents Label586 As Label
+    Private WithEvents Text587 As TextBox
+    Private WithEvents Label595 As Label
+    Private WithEvents Box445 As Shape
+    Private WithEvents Box593 As Shape
+    Private WithEvents Label600 As Label
+    Private WithEvents Label601 As Label
+    Private WithEvents Line603 As Line
+    Private WithEvents Line604 As Line
+    Private WithEvents Line606 As Line
+    Private WithEvents Label607 As Label
+    Private WithEvents Label608 As Label
+    Private WithEvents Label609 As Label
+    Private WithEvents Label610 As Label
+    Private WithEvents Label611 As Label
+    Private WithEvents Label612 As Label
+    Private WithEvents Label613 As Label
+    Private WithEvents Label614 As Label
+    Private WithEvents Label615 As Label
+    Private WithEvents Label616 As Label
+    Private WithEvents Label619 As Label
+    Private WithEvents Line620 As Line
+    Private WithEvents Line621 As Line
+    Private WithEvents Line622 As Line
+    Private WithEvents Line623 As Line
+    Private WithEvents Line624 As Line
+    Private WithEvents Line625 As Line
+    Private WithEvents Line626 As Line
+    Private WithEvents Label670 As Label
+    Private WithEvents Text671 As TextBox
+    Private WithEvents Text449 As TextBox
+    Private WithEvents Label480 As Label
+    Private WithEvents Line672 As Line
+    Private WithEvents Text492 As TextBox
+    Private WithEvents Label493 As Label
+    Private WithEvents Line673 As Line
+    Private WithEvents Label494 As Label
+    Private WithEvents Text495 As TextBox
+    Private WithEvents Line674 As Line
+    Private WithEvents Label708 As Label
+    Private WithEvents Label709 As Label
+    Private WithEvents Text86 As TextBox
+    Private WithEvents Label710 As Label
+    Private WithEvents Label711 As Label
+    Private WithEvents Memo As TextBox
+    Private WithEvents Line715 As Line
+    Private WithEvents Line717 As Line
+    Private WithEvents Label676 As Label
+    Private WithEvents Label677 As Label
+    Private WithEvents Label721 As Label
+    Private WithEvents Label722 As Label
+    Private WithEvents Label669 As Label
+    Private WithEvents Line675 As Line
+    Private WithEvents Line678 As Line
+    Private WithEvents Box679 As Shape
+    Private WithEvents Box680 As Shape
+    Private WithEvents Line681 As Line
+    Private WithEvents Line682 As Line
+    Private WithEvents Line683 As Line
+    Private WithEvents Label684 As Label
+    Private WithEvents Label685 As Label
+    Private WithEvents Line686 As Line
+    Private WithEvents Line687 As Line
+    Private WithEvents Line688 As Line
+    Private WithEvents Line689 As Line
+    Private WithEvents Line691 As Line
+    Private WithEvents Line692 As Line
+    Private WithEvents Label693 As Label
+    Private WithEvents Label694 As Label
+    Private WithEvents Label695 As Label
+    Private WithEvents Label696 As Label
+    Private WithEvents Label697 As Label
+End Class

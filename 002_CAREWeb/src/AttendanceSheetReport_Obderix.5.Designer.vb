@@ -1,0 +1,82 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+
+Partial Public Class AttendanceSheetReport_Obderix
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Line502 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line503 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line504 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line505 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line506 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line529 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box530 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Text573 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text574 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text581 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label582 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line583 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Text584 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label585 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label586 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text587 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Box588 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label589 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label592 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label595 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box445 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box593 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line594 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label600 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label601 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label602 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line603 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line604 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line606 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label607 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label608 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label609 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label610 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label611 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label612 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label613 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label614 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label615 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label616 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label619 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line620 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line621 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line622 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line623 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line624 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line625 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line626 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label670 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text671 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text532 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text533 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line537 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line538 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label539 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label541 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label557 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label558 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label634 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label635 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label636 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label638 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label639 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label640 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line642 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line643 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line644 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label650 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label651 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label652 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label660 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box665 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label666 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label669 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text86 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents SortByLastNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+End Class

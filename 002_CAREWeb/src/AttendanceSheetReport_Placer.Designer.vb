@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class AttendanceSheetReport_Placer
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,141 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class AttendanceSheetReport_SOLRORIA
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents SortByLastNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents SortByLastNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents SortByFirstNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents SortbyFirstNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ProviderNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ProviderNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ProviderIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ProviderIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ChildLastNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ChildLastNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ChildFirstNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ChildFirstNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ScheduleIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ScheduleIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ProgramDisplayHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ProgramDisplayFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ScheduleYearHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ScheduleYearFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ScheduleMonthHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ScheduleMonthFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents txtProviderName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProviderAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProviderCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape5 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents txtChildName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtMaxWeeklyHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtMonthName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtChildAge As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtScheduleStopDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProgramDisplay As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegSun As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegTue As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegThu As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegSat As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegMon As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegWed As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtRegFri As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label496 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProvider As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtChildID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape1 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Shape2 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSecondaryParentName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label663 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line688 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtClassroomName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtDayOfWeek As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCalendarDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Box325 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line414 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line415 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line416 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line419 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line420 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line421 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtHasService As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Box544 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label550 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line23 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line24 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line22 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line572 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line25 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line26 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TimeSheetIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+End Class

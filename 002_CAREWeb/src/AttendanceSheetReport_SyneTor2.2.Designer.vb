@@ -1,0 +1,79 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class AttendanceSheetReport_SyneTor2
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents SortByLastNameHeader As GroupHeader
+    Private WithEvents SortByLastNameFooter As GroupFooter
+    Private WithEvents SortByFirstNameHeader As GroupHeader
+    Private WithEvents SortByFirstNameFooter As GroupFooter
+    Private WithEvents ProviderNameHeader As GroupHeader
+    Private WithEvents ProviderNameFooter As GroupFooter
+    Private WithEvents ProviderIDHeader As GroupHeader
+    Private WithEvents ProviderIDFooter As GroupFooter
+    Private WithEvents ChildLastNameHeader As GroupHeader
+    Private WithEvents ChildLastNameFooter As GroupFooter
+    Private WithEvents ChildFirstNameHeader As GroupHeader
+    Private WithEvents ChildFirstNameFooter As GroupFooter
+    Private WithEvents ScheduleIDHeader As GroupHeader
+    Private WithEvents ScheduleIDFooter As GroupFooter
+    Private WithEvents ProgramDisplayHeader As GroupHeader
+    Private WithEvents ProgramDisplayFooter As GroupFooter
+    Private WithEvents ScheduleYearHeader As GroupHeader
+    Private WithEvents ScheduleYearFooter As GroupFooter
+    Private WithEvents ScheduleMonthHeader As GroupHeader
+    Private WithEvents ScheduleMonthFooter As GroupFooter
+    Private WithEvents AttendanceSheetIDHeader As GroupHeader
+    Private WithEvents AttendanceSheetIDFooter As GroupFooter
+    Private WithEvents ProviderName As TextBox
+    Private WithEvents Text760 As TextBox
+    Private WithEvents Text761 As TextBox
+    Private WithEvents Box593 As Shape
+    Private WithEvents Label595 As Label
+    Private WithEvents Label601 As Label
+    Private WithEvents Label613 As Label
+    Private WithEvents Text451 As TextBox
+    Private WithEvents Label497 As Label
+    Private WithEvents Label496 As Label
+    Private WithEvents Label481 As Label
+    Private WithEvents Text448 As TextBox
+    Private WithEvents Label582 As Label
+    Private WithEvents Line697 As Line
+    Private WithEvents Text442 As TextBox
+    Private WithEvents Text446 As TextBox
+    Private WithEvents Text447 As TextBox
+    Private WithEvents Text449 As TextBox
+    Private WithEvents Text450 As TextBox
+    Private WithEvents Text452 As TextBox
+    Private WithEvents Text453 As TextBox
+    Private WithEvents Text454 As TextBox
+    Private WithEvents Text455 As TextBox
+    Private WithEvents Text456 As TextBox
+    Private WithEvents Text457 As TextBox
+    Private WithEvents Text458 As TextBox
+    Private WithEvents Text459 As TextBox
+    Private WithEvents Text460 As TextBox
+    Private WithEvents Text461 As TextBox
+    Private WithEvents Text462 As TextBox
+    Private WithEvents Text463 As TextBox
+    Private WithEvents Label464 As Label
+    Private WithEvents Label465 As Label
+    Private WithEvents Label466 As Label
+    Private WithEvents Label467 As Label
+    Private WithEvents Label468 As Label
+    Private WithEvents Label469 As Label
+    Private WithEvents Label470 As Label
+    Private WithEvents Text471 As TextBox
+    Private WithEvents Label472 As Label
+    Private WithEvents Line476 As Line
+    Private WithEvents Line477 As Line
+    Private WithEvents Box478 As Shape
+    Private WithEvents Label480 As Label
+    Private WithEvents Line482 As Line
+    Private WithEvents Label483 As Label
+    Private WithEvents Label484 As Label
+    Private WithEvents Label487 As Label
+    Private WithEvents Text488 As TextBox
+    Private WithEvents Text492 As TextBox
+End Class

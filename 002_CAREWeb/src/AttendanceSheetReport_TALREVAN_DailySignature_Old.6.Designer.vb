@@ -1,0 +1,82 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document
+
+Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature_Old
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents txtDate21 As SectionReportModel.TextBox
+    Private WithEvents txtDate22 As SectionReportModel.TextBox
+    Private WithEvents txtDate23 As SectionReportModel.TextBox
+    Private WithEvents txtDate24 As SectionReportModel.TextBox
+    Private WithEvents txtDate25 As SectionReportModel.TextBox
+    Private WithEvents txtDate26 As SectionReportModel.TextBox
+    Private WithEvents txtDate27 As SectionReportModel.TextBox
+    Private WithEvents txtDate28 As SectionReportModel.TextBox
+    Private WithEvents txtDate30 As SectionReportModel.TextBox
+    Private WithEvents txtDate31 As SectionReportModel.TextBox
+    Private WithEvents Line200 As SectionReportModel.Line
+    Private WithEvents Line300 As SectionReportModel.Line
+    Private WithEvents Line400 As SectionReportModel.Line
+    Private WithEvents Line500 As SectionReportModel.Line
+    Private WithEvents Line600 As SectionReportModel.Line
+    Private WithEvents Line700 As SectionReportModel.Line
+    Private WithEvents Line800 As SectionReportModel.Line
+    Private WithEvents Line900 As SectionReportModel.Line
+    Private WithEvents Line101 As SectionReportModel.Line
+    Private WithEvents Line110 As SectionReportModel.Line
+    Private WithEvents Line120 As SectionReportModel.Line
+    Private WithEvents Line130 As SectionReportModel.Line
+    Private WithEvents Line140 As SectionReportModel.Line
+    Private WithEvents Line150 As SectionReportModel.Line
+    Private WithEvents Line160 As SectionReportModel.Line
+    Private WithEvents Line170 As SectionReportModel.Line
+    Private WithEvents Line180 As SectionReportModel.Line
+    Private WithEvents Line190 As SectionReportModel.Line
+    Private WithEvents Line201 As SectionReportModel.Line
+    Private WithEvents Line210 As SectionReportModel.Line
+    Private WithEvents Line220 As SectionReportModel.Line
+    Private WithEvents Line230 As SectionReportModel.Line
+    Private WithEvents Line240 As SectionReportModel.Line
+    Private WithEvents Line250 As SectionReportModel.Line
+    Private WithEvents Line261 As SectionReportModel.Line
+    Private WithEvents Line272 As SectionReportModel.Line
+    Private WithEvents Line282 As SectionReportModel.Line
+    Private WithEvents Line2900 As SectionReportModel.Line
+    Private WithEvents Line3000 As SectionReportModel.Line
+    Private WithEvents Label223 As SectionReportModel.Label
+    Private WithEvents Label224 As SectionReportModel.Label
+    Private WithEvents Label225 As SectionReportModel.Label
+    Private WithEvents Label226 As SectionReportModel.Label
+    Private WithEvents Label227 As SectionReportModel.Label
+    Private WithEvents Label228 As SectionReportModel.Label
+    Private WithEvents Label229 As SectionReportModel.Label
+    Private WithEvents Label230 As SectionReportModel.Label
+    Private WithEvents Label231 As SectionReportModel.Label
+    Private WithEvents Label232 As SectionReportModel.Label
+    Private WithEvents Label233 As SectionReportModel.Label
+    Private WithEvents Label234 As SectionReportModel.Label
+    Private WithEvents Label235 As SectionReportModel.Label
+    Private WithEvents Label239 As SectionReportModel.Label
+    Private WithEvents Label240 As SectionReportModel.Label
+    Private WithEvents Label241 As SectionReportModel.Label
+    Private WithEvents Label242 As SectionReportModel.Label
+    Private WithEvents Label245 As SectionReportModel.Label
+    Private WithEvents Label246 As SectionReportModel.Label
+    Private WithEvents Label247 As SectionReportModel.Label
+    Private WithEvents Label277 As SectionReportModel.Label
+    Private WithEvents Line334 As SectionReportModel.Line
+    Private WithEvents Line335 As SectionReportModel.Line
+    Private WithEvents Line237 As SectionReportModel.Line
+    Private WithEvents Line238 As SectionReportModel.Line
+    Private WithEvents Line243 As SectionReportModel.Line
+    Private WithEvents Line244 As SectionReportModel.Line
+    Private WithEvents Label337 As SectionReportModel.Label
+    Private WithEvents Line338 As SectionReportModel.Line
+    Private WithEvents Label274 As SectionReportModel.Label
+    Private WithEvents Label195 As SectionReportModel.Label
+    Private WithEvents Label183 As SectionReportModel.Label
+    Private WithEvents txtProviderName As SectionReportModel.TextBox
+    Private WithEvents txtProviderAddress1 As SectionReportModel.TextBox
+    Private WithEvents txtProviderID As SectionReportModel.TextBox
+    Private WithEvents txtProviderPhone As SectionReportModel.TextBox
+End Class

@@ -1,0 +1,82 @@
+Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+#Region "Designer Controls"
+    Private WithEvents Line400 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line500 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line600 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line700 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line800 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line900 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line101 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line110 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line120 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line130 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line140 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line150 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line160 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line170 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line180 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line190 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line201 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line210 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line220 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line230 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line240 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line250 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line261 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line272 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line282 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2900 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line3000 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label183 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProviderName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProviderAddress1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtMonth As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtProviderCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStartDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStopDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtTSCount As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtLastPage As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label607 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label608 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label614 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label192 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label194 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label248 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label249 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label252 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label254 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label256 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line269 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line270 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line273 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line383 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line391 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line100 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line31 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line5 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line22 As GrapeCity.ActiveReports.SectionReportModel.Line
+#End Region
+
+End Class

@@ -1,0 +1,83 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class AttendanceSheetReport_ValneLix
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label591 As Label
+    Private WithEvents Label592 As Label
+    Private WithEvents Text588 As TextBox
+    Private WithEvents Label583 As Label
+    Private WithEvents Label582 As Label
+    Private WithEvents Line586 As Line
+    Private WithEvents Line587 As Line
+    Private WithEvents Line589 As Line
+    Private WithEvents Label584 As Label
+    Private WithEvents Label585 As Label
+    Private WithEvents Box594 As Shape
+    Private WithEvents Text446 As TextBox
+    Private WithEvents Text447 As TextBox
+    Private WithEvents Label595 As Label
+    Private WithEvents Label596 As Label
+    Private WithEvents Label597 As Label
+    Private WithEvents Label598 As Label
+    Private WithEvents Label599 As Label
+    Private WithEvents Text600 As TextBox
+    Private WithEvents Text601 As TextBox
+    Private WithEvents Text602 As TextBox
+    Private WithEvents Line603 As Line
+    Private WithEvents Text604 As TextBox
+    Private WithEvents Text605 As TextBox
+    Private WithEvents Label606 As Label
+    Private WithEvents Label607 As Label
+    Private WithEvents Label608 As Label
+    Private WithEvents Label609 As Label
+    Private WithEvents Text611 As TextBox
+    Private WithEvents Text612 As TextBox
+    Private WithEvents Text992 As TextBox
+    Private WithEvents Label993 As Label
+    Private WithEvents Text994 As TextBox
+    Private WithEvents Label995 As Label
+    Private WithEvents Label601 As Label
+    Private WithEvents Label5 As Label
+    Private WithEvents Label693 As Label
+    Private WithEvents Label10 As Label
+    Private WithEvents Label11 As Label
+    Private WithEvents Label8 As Label
+    Private WithEvents Label2 As Label
+    Private WithEvents Label600 As Label
+    Private WithEvents Label3 As Label
+    Private WithEvents Line1 As Line
+    Private WithEvents Line604 As Line
+    Private WithEvents Line622 As Line
+    Private WithEvents Line695 As Line
+    Private WithEvents Line5 As Line
+    Private WithEvents Label12 As Label
+    Private WithEvents Line9 As Line
+    Private WithEvents Line7 As Line
+    Private WithEvents Line594 As Line
+    Private WithEvents Label9 As Label
+    Private WithEvents Line6 As Line
+    Private WithEvents Line8 As Line
+    Private WithEvents Label4 As Label
+    Private WithEvents Box593 As Shape
+    Private WithEvents Label13 As Label
+    Private WithEvents Shape1 As Shape
+    Private WithEvents Box499 As Shape
+    Private WithEvents Line2 As Line
+    Private WithEvents Line3 As Line
+    Private WithEvents Line4 As Line
+    Private WithEvents Line13 As Line
+    Private WithEvents Line14 As Line
+    Private WithEvents Label14 As Label
+    Private WithEvents Label15 As Label
+    Private WithEvents Label16 As Label
+    Private WithEvents Label17 As Label
+    Private WithEvents Label18 As Label
+    Private WithEvents Label7 As Label
+    Private WithEvents Label1 As Label
+    Private WithEvents Line626 As Line
+    Private WithEvents Line10 As Line
+    Private WithEvents Label52 As Label
+    Private WithEvents Shape2 As Shape
+End Class

@@ -1,0 +1,614 @@
+Partial Public Class CW115Report
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart3()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CW115Report))
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        Me.Label186.HyperLink = Nothing
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label186"
+        Me.Label186.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label186.Text = "0-10" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "years"
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 3.583333!
+        CType(Me.Label186, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        Me.Label187.HyperLink = Nothing
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label187"
+        Me.Label187.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label187.Text = "11-12" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "years"
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 3.583333!
+        CType(Me.Label187, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.875!
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.4583333!
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 0!
+        Me.boxPartA.LineWeight = 0!
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "boxPartA"
+        Me.boxPartA.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0!
+        CType(Me.boxPartA, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 3.416667!
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        Me.Label199.HyperLink = Nothing
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 0!
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label199"
+        Me.Label199.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label199.Text = "12e. Other Category Reason(s).  Indicate in the reason the child's age group (0 - 1" &
+    "0 or 11 - 12)."
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 5.791667!
+        CType(Me.Label199, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 7.958333!
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.625!
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 0!
+        Me.boxOtherNoCareReasons.LineWeight = 0!
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "boxOtherNoCareReasons"
+        Me.boxOtherNoCareReasons.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 5.791667!
+        CType(Me.boxOtherNoCareReasons, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 7.958333!
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "FamWelfareWork"
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtFamWelfareWork"
+        Me.txtFamWelfareWork.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtFamWelfareWork.Text = "FamWelfareWork"
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.txtFamWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label204.HyperLink = Nothing
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label204"
+        Me.Label204.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label204.Text = "1"
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.Label204, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "FamCalLearn"
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtFamCalLearn"
+        Me.txtFamCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtFamCalLearn.Text = "FamCalLearn"
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.txtFamCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label206.HyperLink = Nothing
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label206"
+        Me.Label206.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label206.Text = "2"
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.Label206, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "FamNoAid"
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtFamNoAid"
+        Me.txtFamNoAid.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtFamNoAid.Text = "FamNoAid"
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.txtFamNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label208.HyperLink = Nothing
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label208"
+        Me.Label208.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label208.Text = "3"
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.Label208, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "FamSafetyNet"
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtFamSafetyNet"
+        Me.txtFamSafetyNet.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtFamSafetyNet.Text = "FamSafetyNet"
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.txtFamSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label210.HyperLink = Nothing
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label210"
+        Me.Label210.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label210.Text = "4"
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.Label210, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "=[FamWelfareWork]+[FamCalLearn]+[FamNoAid]+[FamSafetyNet]"
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtFamTotal"
+        Me.txtFamTotal.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtFamTotal.Text = "=[FamWelfareWork]+[FamCalLearn]+[FamNoAid]+[FamSafetyNet]"
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.txtFamTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.875!
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label212.HyperLink = Nothing
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label212"
+        Me.Label212.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label212.Text = "5"
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.4583333!
+        CType(Me.Label212, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildWelfareWork"
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildWelfareWork"
+        Me.txtChildWelfareWork.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildWelfareWork.Text = "ChildWelfareWork"
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.75!
+        CType(Me.txtChildWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label214.HyperLink = Nothing
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label214"
+        Me.Label214.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label214.Text = "6"
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Label214, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildCalLearn"
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildCalLearn"
+        Me.txtChildCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildCalLearn.Text = "ChildCalLearn"
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.75!
+        CType(Me.txtChildCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label216.HyperLink = Nothing
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label216"
+        Me.Label216.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label216.Text = "7"
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Label216, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildNoAid"
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildNoAid"
+        Me.txtChildNoAid.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildNoAid.Text = "ChildNoAid"
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.75!
+        CType(Me.txtChildNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label218.HyperLink = Nothing
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label218"
+        Me.Label218.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label218.Text = "8"
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Label218, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildSafetyNet"
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildSafetyNet"
+        Me.txtChildSafetyNet.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildSafetyNet.Text = "ChildSafetyNet"
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.75!
+        CType(Me.txtChildSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label220.HyperLink = Nothing
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label220"
+        Me.Label220.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label220.Text = "9"
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Label220, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "=[ChildWelfareWork]+[ChildCalLearn]+[ChildNoAid]+[ChildSafetyNet]"
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildTotal"
+        Me.txtChildTotal.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildTotal.Text = "=[ChildWelfareWork]+[ChildCalLearn]+[ChildNoAid]+[ChildSafetyNet]"
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.75!
+        CType(Me.txtChildTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.875!
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label222.HyperLink = Nothing
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label222"
+        Me.Label222.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label222.Text = "10"
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Label222, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildExemptWelfareWork"
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildExemptWelfareWork"
+        Me.txtChildExemptWelfareWork.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildExemptWelfareWork.Text = "ChildExemptWelfareWork"
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.txtChildExemptWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label224.HyperLink = Nothing
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label224"
+        Me.Label224.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label224.Text = "11"
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.Label224, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        Me.Box231.LineWeight = 0!
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Box231"
+        Me.Box231.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Box231, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        Me.Box232.LineWeight = 0!
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Box232"
+        Me.Box232.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Box232, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        Me.Box233.LineWeight = 0!
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Box233"
+        Me.Box233.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Box233, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.2916667!
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        Me.Box234.LineWeight = 0!
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Box234"
+        Me.Box234.RoundingRadius = CType(9.999999!, GrapeCity.ActiveReports.Controls.CornersRadius)
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.625!
+        CType(Me.Box234, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildExemptCalLearn"
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildExemptCalLearn"
+        Me.txtChildExemptCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildExemptCalLearn.Text = "ChildExemptCalLearn"
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.txtChildExemptCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label238.HyperLink = Nothing
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label238"
+        Me.Label238.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label238.Text = "12"
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.Label238, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildExemptNoAid"
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildExemptNoAid"
+        Me.txtChildExemptNoAid.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildExemptNoAid.Text = "ChildExemptNoAid"
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.txtChildExemptNoAid, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label241.HyperLink = Nothing
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.25!
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label241"
+        Me.Label241.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label241.Text = "13"
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.Label241, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildExemptSafetyNet"
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildExemptSafetyNet"
+        Me.txtChildExemptSafetyNet.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildExemptSafetyNet.Text = "ChildExemptSafetyNet"
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.txtChildExemptSafetyNet, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label244.HyperLink = Nothing
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 6.166667!
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label244"
+        Me.Label244.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label244.Text = "14"
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.Label244, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "=[ChildExemptWelfareWork]+[ChildExemptCalLearn]+[ChildExemptNoAid]+[ChildExemptSa" &
+    "fetyNet]"
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildExemptTotal"
+        Me.txtChildExemptTotal.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildExemptTotal.Text = "=[ChildExemptWelfareWork]+[ChildExemptCalLearn]+[ChildExemptNoAid]+[ChildExemptSaf" &
+    "etyNet]"
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.txtChildExemptTotal, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.875!
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label247.HyperLink = Nothing
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 7.083333!
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label247"
+        Me.Label247.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label247.Text = "15"
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9166667!
+        CType(Me.Label247, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildLicensedWelfareWork"
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildLicensedWelfareWork"
+        Me.txtChildLicensedWelfareWork.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildLicensedWelfareWork.Text = "ChildLicensedWelfareWork"
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.083333!
+        CType(Me.txtChildLicensedWelfareWork, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label250.HyperLink = Nothing
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label250"
+        Me.Label250.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label250.Text = "16"
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.083333!
+        CType(Me.Label250, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ChildLicensedCalLearn"
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtChildLicensedCalLearn"
+        Me.txtChildLicensedCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtChildLicensedCalLearn.Text = "ChildLicensedCalLearn"
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.083333!
+        CType(Me.txtChildLicensedCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label253.HyperLink = Nothing
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label253"
+        Me.Label253.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label253.Text = "17"
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.083333!
+        CType(Me.Label253, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label256.HyperLink = Nothing
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label256"
+        Me.Label256.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label256.Text = "26"
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.541667!
+        CType(Me.Label256, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ExpendituresLicensedTotalWelfare"
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtExpendituresLicensedTotalWelfare"
+        Me.txtExpendituresLicensedTotalWelfare.OutputFormat = resources.GetString("txtExpendituresLicensedTotalWelfare.OutputFormat")
+        Me.txtExpendituresLicensedTotalWelfare.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtExpendituresLicensedTotalWelfare.Text = "ExpendituresLicensedTotalWelfare"
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.708333!
+        CType(Me.txtExpendituresLicensedTotalWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label259.HyperLink = Nothing
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label259"
+        Me.Label259.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label259.Text = "31"
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.708333!
+        CType(Me.Label259, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "Stage1WaitToTxProgramWelfare"
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtStage1WaitToTxProgramWelfare"
+        Me.txtStage1WaitToTxProgramWelfare.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtStage1WaitToTxProgramWelfare.Text = "Stage1WaitToTxProgramWelfare"
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.875!
+        CType(Me.txtStage1WaitToTxProgramWelfare, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label262.HyperLink = Nothing
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 3.416667!
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label262"
+        Me.Label262.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label262.Text = "36"
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.875!
+        CType(Me.Label262, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label265.HyperLink = Nothing
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label265"
+        Me.Label265.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label265.Text = "22"
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.25!
+        CType(Me.Label265, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ExpendituresExemptTotalCalLearn"
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtExpendituresExemptTotalCalLearn"
+        Me.txtExpendituresExemptTotalCalLearn.OutputFormat = resources.GetString("txtExpendituresExemptTotalCalLearn.OutputFormat")
+        Me.txtExpendituresExemptTotalCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtExpendituresExemptTotalCalLearn.Text = "ExpendituresExemptTotalCalLearn"
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.541667!
+        CType(Me.txtExpendituresExemptTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.125!
+        Me.Label268.HyperLink = Nothing
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "Label268"
+        Me.Label268.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.Label268.Text = "27"
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.541667!
+        CType(Me.Label268, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.125!
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "ExpendituresLicensedTotalCalLearn"
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.1666667!
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 4.333333!
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "txtExpendituresLicensedTotalCalLearn"
+        Me.txtExpendituresLicensedTotalCalLearn.OutputFormat = resources.GetString("txtExpendituresLicensedTotalCalLearn.OutputFormat")
+        Me.txtExpendituresLicensedTotalCalLearn.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
+        Me.txtExpendituresLicensedTotalCalLearn.Text = "ExpendituresLicensedTotalCalLearn"
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.708333!
+        CType(Me.txtExpendituresLicensedTotalCalLearn, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9166667!
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class CalWORKsCaseloadReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class CalWORKsCaseloadReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,3020 @@
+Partial Public Class CertificateFamilyAllChildrenReport_Default
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CertificateFamilyAllChildrenReport_Default))
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtNoDetail = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.chkRateBook = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkDinner = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkSeverelyHandicapped = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkEvening = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkSaturday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkVariable = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.txtRateType = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtStartTime = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtStopTime = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtDailyHours = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtWeeklyHours = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFTRate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPTRate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFTCoPay = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPTCoPay = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line319 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line323 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtProgramCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtScheduleDetailID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.chkSunday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkMonday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkTuesday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkWednesday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkThursday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkFriday = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkWeekend = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkSpecialNeeds = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkExceptionalNeeds = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkBreakfast = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkLunch = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkSnack = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.txtvarHours = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.Label446 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.ScheduleTypeHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.txtScheduleType = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label325 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label327 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label305 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label303 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label326 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line322 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label352 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label353 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label354 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label328 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label330 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label331 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label333 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label335 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label341 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label342 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label343 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label344 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label345 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label346 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label371 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label373 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label375 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label377 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label379 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label381 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label383 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label385 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label387 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label389 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line325 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label337 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label329 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line320 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label429 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ScheduleTypeFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.txtTotalHours = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line369 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line324 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.lblRateTypeCodes = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ProviderIDHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.txtAgencyName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyCSZ = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyPhoneExtension = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label32 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label33 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtParentName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label134 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtFamilyID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lblCertificateRedeemable = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line147 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line148 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line149 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.lblCertificateNontransferrable = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblCertificate = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line263 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtSpecialist = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label125 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line153 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtFullTimeFee = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPartTimeFee = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label452 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line453 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line454 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label449 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label451 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblAgreement = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblAgreementRedeemable = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblAgreementNontransferrable = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.FeeRateType = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.LogoImage = New GrapeCity.ActiveReports.SectionReportModel.Picture()
+        Me.ProviderIDFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.txtProviderPayeeName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label175 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtProviderAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label178 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtProviderID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line180 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line182 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label216 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtProviderType = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line241 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.subText = New GrapeCity.ActiveReports.SectionReportModel.SubReport()
+        Me.txtProviderTypeID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtProviderPayeeNameLabel = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.SpecialistLastNameSortHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.SpecialistLastNameSortFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.SpecialistFirstNameSortHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.SpecialistFirstNameSortFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.ProgramSortHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ProgramSortFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.ParentLastNameSortHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ParentLastNameSortFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.ProviderPayeeNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ProviderPayeeNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.LastNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.LastNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.FirstNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.FirstNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label242 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtMemoOverRMR = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtMemo = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.GroupIDHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line4 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line5 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line6 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line10 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.GroupIDFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtRegistrationMaterials = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lblPaidByAgency = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblPaidByParent = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line7 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line8 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line9 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.chkPaidByAgency = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkPaidByParent = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox3 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkAboveRMR = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkNonZeroCoPay = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.Label229 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label231 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.chkEnrolled = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.chkActual = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.Label136 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtStartDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtStopDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lblStopDate = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lnStopDate = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line150 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.TextBox5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        CType(Me.txtNoDetail, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkRateBook, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkDinner, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkSeverelyHandicapped, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkEvening, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkSaturday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkVariable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRateType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStartTime, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStopTime, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDailyHours, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtWeeklyHours, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFTRate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPTRate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFTCoPay, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPTCoPay, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProgramCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtScheduleDetailID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkSunday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkMonday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkTuesday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkWednesday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkThursday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkFriday, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkWeekend, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkSpecialNeeds, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkExceptionalNeeds, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkBreakfast, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkLunch, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkSnack, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtvarHours, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label446, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtScheduleType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label325, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label327, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label305, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label303, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label326, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label352, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label353, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label354, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label328, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label330, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label331, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label333, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label335, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label341, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label342, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label343, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label344, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label345, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label346, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label371, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label373, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label375, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label377, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label379, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label381, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label383, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label385, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label387, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label389, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label337, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label329, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label429, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTotalHours, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblRateTypeCodes, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyCSZ, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyPhoneExtension, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtParentName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label134, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblCertificateRedeemable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblCertificateNontransferrable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblCertificate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFullTimeFee, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPartTimeFee, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label452, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label449, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label451, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblAgreement, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblAgreementRedeemable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblAgreementNontransferrable, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.FeeRateType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LogoImage, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderPayeeName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label175, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label178, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label216, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderType, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderTypeID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderPayeeNameLabel, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label242, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMemoOverRMR, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtMemo, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtRegistrationMaterials, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblPaidByAgency, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblPaidByParent, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkPaidByAgency, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkPaidByParent, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkAboveRMR, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkNonZeroCoPay, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label229, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label231, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkEnrolled, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.chkActual, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label136, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStartDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStopDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblStopDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Height = 0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.Detail.BackColor = System.Drawing.Color.White
+        Me.Detail.CanShrink = True
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtNoDetail, Me.chkRateBook, Me.chkDinner, Me.chkSeverelyHandicapped, Me.chkEvening, Me.chkSaturday, Me.chkVariable, Me.txtRateType, Me.txtStartTime, Me.txtStopTime, Me.txtDailyHours, Me.txtWeeklyHours, Me.txtFTRate, Me.txtPTRate, Me.txtFTCoPay, Me.txtPTCoPay, Me.Line319, Me.Line323, Me.txtProgramCode, Me.txtScheduleDetailID, Me.chkSunday, Me.chkMonday, Me.chkTuesday, Me.chkWednesday, Me.chkThursday, Me.chkFriday, Me.chkWeekend, Me.chkSpecialNeeds, Me.chkExceptionalNeeds, Me.chkBreakfast, Me.chkLunch, Me.chkSnack, Me.txtvarHours, Me.TextBox5})
+        Me.Detail.Height = 0.167!
+        Me.Detail.Name = "Detail"
+        '
+        'txtNoDetail
+        '
+        Me.txtNoDetail.Height = 0.1666667!
+        Me.txtNoDetail.Left = 0!
+        Me.txtNoDetail.Name = "txtNoDetail"
+        Me.txtNoDetail.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: left; ddo-char-set: 1"
+        Me.txtNoDetail.Tag = ""
+        Me.txtNoDetail.Text = "  No day or rate information has been entered for this schedule."
+        Me.txtNoDetail.Top = 0!
+        Me.txtNoDetail.Width = 7.90625!
+        '
+        'chkRateBook
+        '
+        Me.chkRateBook.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkRateBook.DataField = "RateBook"
+        Me.chkRateBook.Height = 0.167!
+        Me.chkRateBook.Left = 7.083!
+        Me.chkRateBook.Name = "chkRateBook"
+        Me.chkRateBook.Style = ""
+        Me.chkRateBook.Text = ""
+        Me.chkRateBook.Top = 0!
+        Me.chkRateBook.Width = 0.2080001!
+        '
+        'chkDinner
+        '
+        Me.chkDinner.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkDinner.DataField = "Dinner"
+        Me.chkDinner.Height = 0.167!
+        Me.chkDinner.Left = 7.792!
+        Me.chkDinner.Name = "chkDinner"
+        Me.chkDinner.Style = ""
+        Me.chkDinner.Text = ""
+        Me.chkDinner.Top = 0!
+        Me.chkDinner.Width = 0.2079997!
+        '
+        'chkSeverelyHandicapped
+        '
+        Me.chkSeverelyHandicapped.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkSeverelyHandicapped.DataField = "SeverelyHandicapped"
+        Me.chkSeverelyHandicapped.Height = 0.167!
+        Me.chkSeverelyHandicapped.Left = 3.999!
+        Me.chkSeverelyHandicapped.Name = "chkSeverelyHandicapped"
+        Me.chkSeverelyHandicapped.Style = ""
+        Me.chkSeverelyHandicapped.Text = ""
+        Me.chkSeverelyHandicapped.Top = 0!
+        Me.chkSeverelyHandicapped.Width = 0.2080001!
+        '
+        'chkEvening
+        '
+        Me.chkEvening.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkEvening.DataField = "Evening"
+        Me.chkEvening.Height = 0.167!
+        Me.chkEvening.Left = 3.167!
+        Me.chkEvening.Name = "chkEvening"
+        Me.chkEvening.Style = ""
+        Me.chkEvening.Text = ""
+        Me.chkEvening.Top = 0!
+        Me.chkEvening.Width = 0.2080002!
+        '
+        'chkSaturday
+        '
+        Me.chkSaturday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkSaturday.DataField = "Saturday"
+        Me.chkSaturday.Height = 0.167!
+        Me.chkSaturday.Left = 1.25!
+        Me.chkSaturday.Name = "chkSaturday"
+        Me.chkSaturday.Style = ""
+        Me.chkSaturday.Text = ""
+        Me.chkSaturday.Top = 0!
+        Me.chkSaturday.Width = 0.1669998!
+        '
+        'chkVariable
+        '
+        Me.chkVariable.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkVariable.DataField = "Variable"
+        Me.chkVariable.Height = 0.167!
+        Me.chkVariable.Left = 0!
+        Me.chkVariable.Name = "chkVariable"
+        Me.chkVariable.Style = ""
+        Me.chkVariable.Text = ""
+        Me.chkVariable.Top = 0!
+        Me.chkVariable.Width = 0.25!
+        '
+        'txtRateType
+        '
+        Me.txtRateType.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtRateType.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtRateType.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtRateType.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtRateType.DataField = "RateType"
+        Me.txtRateType.Height = 0.1666667!
+        Me.txtRateType.Left = 4.208333!
+        Me.txtRateType.Name = "txtRateType"
+        Me.txtRateType.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: center; ddo-char-set: 1"
+        Me.txtRateType.Tag = ""
+        Me.txtRateType.Text = "RateType"
+        Me.txtRateType.Top = 0!
+        Me.txtRateType.Width = 0.4583333!
+        '
+        'txtStartTime
+        '
+        Me.txtStartTime.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStartTime.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStartTime.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStartTime.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStartTime.DataField = "StartTime"
+        Me.txtStartTime.Height = 0.1666667!
+        Me.txtStartTime.Left = 1.416667!
+        Me.txtStartTime.Name = "txtStartTime"
+        Me.txtStartTime.OutputFormat = resources.GetString("txtStartTime.OutputFormat")
+        Me.txtStartTime.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: center; ddo-char-set: 1"
+        Me.txtStartTime.Tag = ""
+        Me.txtStartTime.Text = "StartTime"
+        Me.txtStartTime.Top = 0!
+        Me.txtStartTime.Width = 0.5416667!
+        '
+        'txtStopTime
+        '
+        Me.txtStopTime.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStopTime.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStopTime.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStopTime.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtStopTime.DataField = "StopTime"
+        Me.txtStopTime.Height = 0.1666667!
+        Me.txtStopTime.Left = 1.958333!
+        Me.txtStopTime.Name = "txtStopTime"
+        Me.txtStopTime.OutputFormat = resources.GetString("txtStopTime.OutputFormat")
+        Me.txtStopTime.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: center; ddo-char-set: 1"
+        Me.txtStopTime.Tag = ""
+        Me.txtStopTime.Text = "StopTime"
+        Me.txtStopTime.Top = 0!
+        Me.txtStopTime.Width = 0.5416667!
+        '
+        'txtDailyHours
+        '
+        Me.txtDailyHours.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtDailyHours.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtDailyHours.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtDailyHours.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtDailyHours.DataField = "Hours"
+        Me.txtDailyHours.Height = 0.1666667!
+        Me.txtDailyHours.Left = 2.5!
+        Me.txtDailyHours.Name = "txtDailyHours"
+        Me.txtDailyHours.OutputFormat = resources.GetString("txtDailyHours.OutputFormat")
+        Me.txtDailyHours.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtDailyHours.Tag = ""
+        Me.txtDailyHours.Text = "Hours"
+        Me.txtDailyHours.Top = 0!
+        Me.txtDailyHours.Width = 0.3333333!
+        '
+        'txtWeeklyHours
+        '
+        Me.txtWeeklyHours.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtWeeklyHours.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtWeeklyHours.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtWeeklyHours.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtWeeklyHours.DataField = "WeeklyHours"
+        Me.txtWeeklyHours.Height = 0.1666667!
+        Me.txtWeeklyHours.Left = 2.833333!
+        Me.txtWeeklyHours.Name = "txtWeeklyHours"
+        Me.txtWeeklyHours.OutputFormat = resources.GetString("txtWeeklyHours.OutputFormat")
+        Me.txtWeeklyHours.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtWeeklyHours.Tag = ""
+        Me.txtWeeklyHours.Text = "WeeklyHours"
+        Me.txtWeeklyHours.Top = 0!
+        Me.txtWeeklyHours.Width = 0.3333333!
+        '
+        'txtFTRate
+        '
+        Me.txtFTRate.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTRate.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTRate.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTRate.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTRate.DataField = "FullTimeRate"
+        Me.txtFTRate.Height = 0.1666667!
+        Me.txtFTRate.Left = 5.041667!
+        Me.txtFTRate.Name = "txtFTRate"
+        Me.txtFTRate.OutputFormat = resources.GetString("txtFTRate.OutputFormat")
+        Me.txtFTRate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtFTRate.Tag = ""
+        Me.txtFTRate.Text = "FullTimeRate"
+        Me.txtFTRate.Top = 0!
+        Me.txtFTRate.Width = 0.5416667!
+        '
+        'txtPTRate
+        '
+        Me.txtPTRate.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTRate.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTRate.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTRate.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTRate.DataField = "PartTimeRate"
+        Me.txtPTRate.Height = 0.1666667!
+        Me.txtPTRate.Left = 5.583333!
+        Me.txtPTRate.Name = "txtPTRate"
+        Me.txtPTRate.OutputFormat = resources.GetString("txtPTRate.OutputFormat")
+        Me.txtPTRate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtPTRate.Tag = ""
+        Me.txtPTRate.Text = "PartTimeRate"
+        Me.txtPTRate.Top = 0!
+        Me.txtPTRate.Width = 0.5416667!
+        '
+        'txtFTCoPay
+        '
+        Me.txtFTCoPay.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTCoPay.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTCoPay.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTCoPay.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFTCoPay.DataField = "FullTimeCoPay"
+        Me.txtFTCoPay.Height = 0.1666667!
+        Me.txtFTCoPay.Left = 6.125!
+        Me.txtFTCoPay.Name = "txtFTCoPay"
+        Me.txtFTCoPay.OutputFormat = resources.GetString("txtFTCoPay.OutputFormat")
+        Me.txtFTCoPay.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtFTCoPay.Tag = ""
+        Me.txtFTCoPay.Text = "FullTimeCoPay"
+        Me.txtFTCoPay.Top = 0!
+        Me.txtFTCoPay.Width = 0.4583333!
+        '
+        'txtPTCoPay
+        '
+        Me.txtPTCoPay.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTCoPay.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTCoPay.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTCoPay.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPTCoPay.DataField = "PartTimeCoPay"
+        Me.txtPTCoPay.Height = 0.1666667!
+        Me.txtPTCoPay.Left = 6.583333!
+        Me.txtPTCoPay.Name = "txtPTCoPay"
+        Me.txtPTCoPay.OutputFormat = resources.GetString("txtPTCoPay.OutputFormat")
+        Me.txtPTCoPay.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtPTCoPay.Tag = ""
+        Me.txtPTCoPay.Text = "PartTimeCoPay"
+        Me.txtPTCoPay.Top = 0!
+        Me.txtPTCoPay.Width = 0.5!
+        '
+        'Line319
+        '
+        Me.Line319.Height = 0.1666667!
+        Me.Line319.Left = 0!
+        Me.Line319.LineWeight = 2.0!
+        Me.Line319.Name = "Line319"
+        Me.Line319.Tag = ""
+        Me.Line319.Top = 0!
+        Me.Line319.Width = 0.0!
+        Me.Line319.X1 = 0!
+        Me.Line319.X2 = 0!
+        Me.Line319.Y1 = 0!
+        Me.Line319.Y2 = 0.1666667!
+        '
+        'Line323
+        '
+        Me.Line323.Height = 0.1666667!
+        Me.Line323.Left = 8.0!
+        Me.Line323.LineWeight = 2.0!
+        Me.Line323.Name = "Line323"
+        Me.Line323.Tag = ""
+        Me.Line323.Top = 0!
+        Me.Line323.Width = 0.0!
+        Me.Line323.X1 = 8.0!
+        Me.Line323.X2 = 8.0!
+        Me.Line323.Y1 = 0!
+        Me.Line323.Y2 = 0.1666667!
+        '
+        'txtProgramCode
+        '
+        Me.txtProgramCode.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramCode.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramCode.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramCode.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramCode.DataField = "ProgramCode"
+        Me.txtProgramCode.Height = 0.1666667!
+        Me.txtProgramCode.Left = 4.666667!
+        Me.txtProgramCode.Name = "txtProgramCode"
+        Me.txtProgramCode.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: center; ddo-char-set: 1"
+        Me.txtProgramCode.Tag = ""
+        Me.txtProgramCode.Text = "ProgramCode"
+        Me.txtProgramCode.Top = 0!
+        Me.txtProgramCode.Width = 0.375!
+        '
+        'txtScheduleDetailID
+        '
+        Me.txtScheduleDetailID.DataField = "ScheduleDetailID"
+        Me.txtScheduleDetailID.Height = 0.1458333!
+        Me.txtScheduleDetailID.Left = 3.229!
+        Me.txtScheduleDetailID.Name = "txtScheduleDetailID"
+        Me.txtScheduleDetailID.Style = "background-color: Aqua; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: left; ddo-char-set: 1"
+        Me.txtScheduleDetailID.Tag = ""
+        Me.txtScheduleDetailID.Text = "ScheduleDetailID"
+        Me.txtScheduleDetailID.Top = 0!
+        Me.txtScheduleDetailID.Visible = False
+        Me.txtScheduleDetailID.Width = 0.5!
+        '
+        'chkSunday
+        '
+        Me.chkSunday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkSunday.DataField = "Sunday"
+        Me.chkSunday.Height = 0.167!
+        Me.chkSunday.Left = 0.25!
+        Me.chkSunday.Name = "chkSunday"
+        Me.chkSunday.Style = ""
+        Me.chkSunday.Text = ""
+        Me.chkSunday.Top = 0!
+        Me.chkSunday.Width = 0.1669998!
+        '
+        'chkMonday
+        '
+        Me.chkMonday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkMonday.DataField = "Monday"
+        Me.chkMonday.Height = 0.167!
+        Me.chkMonday.Left = 0.416!
+        Me.chkMonday.Name = "chkMonday"
+        Me.chkMonday.Style = ""
+        Me.chkMonday.Text = ""
+        Me.chkMonday.Top = 0!
+        Me.chkMonday.Width = 0.1669998!
+        '
+        'chkTuesday
+        '
+        Me.chkTuesday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkTuesday.DataField = "Tuesday"
+        Me.chkTuesday.Height = 0.167!
+        Me.chkTuesday.Left = 0.583!
+        Me.chkTuesday.Name = "chkTuesday"
+        Me.chkTuesday.Style = ""
+        Me.chkTuesday.Text = ""
+        Me.chkTuesday.Top = 0!
+        Me.chkTuesday.Width = 0.1669998!
+        '
+        'chkWednesday
+        '
+        Me.chkWednesday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkWednesday.DataField = "Wednesday"
+        Me.chkWednesday.Height = 0.167!
+        Me.chkWednesday.Left = 0.7500001!
+        Me.chkWednesday.Name = "chkWednesday"
+        Me.chkWednesday.Style = ""
+        Me.chkWednesday.Text = ""
+        Me.chkWednesday.Top = 0!
+        Me.chkWednesday.Width = 0.1669998!
+        '
+        'chkThursday
+        '
+        Me.chkThursday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkThursday.DataField = "Thursday"
+        Me.chkThursday.Height = 0.167!
+        Me.chkThursday.Left = 0.9160001!
+        Me.chkThursday.Name = "chkThursday"
+        Me.chkThursday.Style = ""
+        Me.chkThursday.Text = ""
+        Me.chkThursday.Top = 0!
+        Me.chkThursday.Width = 0.1669998!
+        '
+        'chkFriday
+        '
+        Me.chkFriday.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkFriday.DataField = "Friday"
+        Me.chkFriday.Height = 0.167!
+        Me.chkFriday.Left = 1.083!
+        Me.chkFriday.Name = "chkFriday"
+        Me.chkFriday.Style = ""
+        Me.chkFriday.Text = ""
+        Me.chkFriday.Top = 0!
+        Me.chkFriday.Width = 0.1669998!
+        '
+        'chkWeekend
+        '
+        Me.chkWeekend.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkWeekend.DataField = "Weekend"
+        Me.chkWeekend.Height = 0.167!
+        Me.chkWeekend.Left = 3.374!
+        Me.chkWeekend.Name = "chkWeekend"
+        Me.chkWeekend.Style = ""
+        Me.chkWeekend.Text = ""
+        Me.chkWeekend.Top = 0!
+        Me.chkWeekend.Width = 0.2080001!
+        '
+        'chkSpecialNeeds
+        '
+        Me.chkSpecialNeeds.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkSpecialNeeds.DataField = "SpecialNeeds"
+        Me.chkSpecialNeeds.Height = 0.167!
+        Me.chkSpecialNeeds.Left = 3.584!
+        Me.chkSpecialNeeds.Name = "chkSpecialNeeds"
+        Me.chkSpecialNeeds.Style = ""
+        Me.chkSpecialNeeds.Text = ""
+        Me.chkSpecialNeeds.Top = 0!
+        Me.chkSpecialNeeds.Width = 0.2080001!
+        '
+        'chkExceptionalNeeds
+        '
+        Me.chkExceptionalNeeds.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkExceptionalNeeds.DataField = "ExceptionalNeeds"
+        Me.chkExceptionalNeeds.Height = 0.167!
+        Me.chkExceptionalNeeds.Left = 3.791!
+        Me.chkExceptionalNeeds.Name = "chkExceptionalNeeds"
+        Me.chkExceptionalNeeds.Style = ""
+        Me.chkExceptionalNeeds.Text = ""
+        Me.chkExceptionalNeeds.Top = 0!
+        Me.chkExceptionalNeeds.Width = 0.2080001!
+        '
+        'chkBreakfast
+        '
+        Me.chkBreakfast.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkBreakfast.DataField = "Breakfast"
+        Me.chkBreakfast.Height = 0.167!
+        Me.chkBreakfast.Left = 7.292!
+        Me.chkBreakfast.Name = "chkBreakfast"
+        Me.chkBreakfast.Style = ""
+        Me.chkBreakfast.Text = ""
+        Me.chkBreakfast.Top = 0!
+        Me.chkBreakfast.Width = 0.1659998!
+        '
+        'chkLunch
+        '
+        Me.chkLunch.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkLunch.DataField = "Lunch"
+        Me.chkLunch.Height = 0.167!
+        Me.chkLunch.Left = 7.458!
+        Me.chkLunch.Name = "chkLunch"
+        Me.chkLunch.Style = ""
+        Me.chkLunch.Text = ""
+        Me.chkLunch.Top = 0!
+        Me.chkLunch.Width = 0.1659999!
+        '
+        'chkSnack
+        '
+        Me.chkSnack.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkSnack.DataField = "Snack"
+        Me.chkSnack.Height = 0.167!
+        Me.chkSnack.Left = 7.624001!
+        Me.chkSnack.Name = "chkSnack"
+        Me.chkSnack.Style = ""
+        Me.chkSnack.Text = ""
+        Me.chkSnack.Top = 0!
+        Me.chkSnack.Width = 0.1659999!
+        '
+        'txtvarHours
+        '
+        Me.txtvarHours.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtvarHours.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtvarHours.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtvarHours.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtvarHours.DataField = "VarHours"
+        Me.txtvarHours.Height = 0.167!
+        Me.txtvarHours.Left = 1.417!
+        Me.txtvarHours.Name = "txtvarHours"
+        Me.txtvarHours.OutputFormat = resources.GetString("txtvarHours.OutputFormat")
+        Me.txtvarHours.Style = "font-family: Arial; font-size: 6pt; text-align: left; ddo-char-set: 1"
+        Me.txtvarHours.Text = "txtRegularHours"
+        Me.txtvarHours.Top = 0!
+        Me.txtvarHours.Visible = False
+        Me.txtvarHours.Width = 1.74!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.BackColor = System.Drawing.Color.White
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label446, Me.ReportInfo2})
+        Me.PageFooter.Height = 0.1667!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'Label446
+        '
+        Me.Label446.Height = 0.1666667!
+        Me.Label446.HyperLink = Nothing
+        Me.Label446.Left = 6.375!
+        Me.Label446.Name = "Label446"
+        Me.Label446.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right; ddo-char-set" &
+    ": 1"
+        Me.Label446.Tag = ""
+        Me.Label446.Text = "Print Date:"
+        Me.Label446.Top = 0!
+        Me.Label446.Width = 0.5833333!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "{RunDateTime:M/d/yyyy}"
+        Me.ReportInfo2.Height = 0.166!
+        Me.ReportInfo2.Left = 7.032001!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8pt; ddo-char-set: 1"
+        Me.ReportInfo2.Top = 0.0003333278!
+        Me.ReportInfo2.Width = 0.9680001!
+        '
+        'ScheduleTypeHeader
+        '
+        Me.ScheduleTypeHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtScheduleType, Me.Label325, Me.Label327, Me.Label305, Me.Label303, Me.Label326, Me.Line322, Me.Label352, Me.Label353, Me.Label354, Me.Label328, Me.Label330, Me.Label331, Me.Label333, Me.Label335, Me.Label341, Me.Label342, Me.Label343, Me.Label344, Me.Label345, Me.Label346, Me.Label371, Me.Label373, Me.Label375, Me.Label377, Me.Label379, Me.Label381, Me.Label383, Me.Label385, Me.Label387, Me.Label389, Me.Line325, Me.Label337, Me.Label329, Me.Line320, Me.Label429, Me.Line2})
+        Me.ScheduleTypeHeader.DataField = "ScheduleType"
+        Me.ScheduleTypeHeader.Height = 0.5416667!
+        Me.ScheduleTypeHeader.Name = "ScheduleTypeHeader"
+        '
+        'txtScheduleType
+        '
+        Me.txtScheduleType.DataField = "ScheduleType"
+        Me.txtScheduleType.Height = 0.1666667!
+        Me.txtScheduleType.Left = 0!
+        Me.txtScheduleType.Name = "txtScheduleType"
+        Me.txtScheduleType.Style = "background-color: Silver; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: center"
+        Me.txtScheduleType.Tag = ""
+        Me.txtScheduleType.Text = "ScheduleType"
+        Me.txtScheduleType.Top = 4.166668E-02!
+        Me.txtScheduleType.Width = 8.0!
+        '
+        'Label325
+        '
+        Me.Label325.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label325.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label325.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label325.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label325.Height = 0.1659722!
+        Me.Label325.HyperLink = Nothing
+        Me.Label325.Left = 5.041667!
+        Me.Label325.Name = "Label325"
+        Me.Label325.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label325.Tag = "DetachedLabel"
+        Me.Label325.Text = " $ Rate"
+        Me.Label325.Top = 0.2083333!
+        Me.Label325.Width = 1.083333!
+        '
+        'Label327
+        '
+        Me.Label327.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label327.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label327.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label327.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label327.Height = 0.1666667!
+        Me.Label327.HyperLink = Nothing
+        Me.Label327.Left = 5.583333!
+        Me.Label327.Name = "Label327"
+        Me.Label327.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label327.Tag = "DetachedLabel"
+        Me.Label327.Text = " PT"
+        Me.Label327.Top = 0.375!
+        Me.Label327.Width = 0.5416667!
+        '
+        'Label305
+        '
+        Me.Label305.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label305.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label305.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label305.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label305.Height = 0.3326389!
+        Me.Label305.HyperLink = Nothing
+        Me.Label305.Left = 2.833333!
+        Me.Label305.Name = "Label305"
+        Me.Label305.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label305.Tag = "DetachedLabel"
+        Me.Label305.Text = "Wkly" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Hrs"
+        Me.Label305.Top = 0.2083333!
+        Me.Label305.Width = 0.3326389!
+        '
+        'Label303
+        '
+        Me.Label303.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label303.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label303.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label303.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label303.Height = 0.3333333!
+        Me.Label303.HyperLink = Nothing
+        Me.Label303.Left = 4.208333!
+        Me.Label303.Name = "Label303"
+        Me.Label303.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label303.Tag = "DetachedLabel"
+        Me.Label303.Text = "Rate" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Type*"
+        Me.Label303.Top = 0.2083333!
+        Me.Label303.Width = 0.4583333!
+        '
+        'Label326
+        '
+        Me.Label326.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label326.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label326.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label326.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label326.Height = 0.1666667!
+        Me.Label326.HyperLink = Nothing
+        Me.Label326.Left = 5.041667!
+        Me.Label326.Name = "Label326"
+        Me.Label326.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label326.Tag = "DetachedLabel"
+        Me.Label326.Text = " FT"
+        Me.Label326.Top = 0.375!
+        Me.Label326.Width = 0.5416667!
+        '
+        'Line322
+        '
+        Me.Line322.Height = 0.0!
+        Me.Line322.Left = 0!
+        Me.Line322.LineWeight = 3.0!
+        Me.Line322.Name = "Line322"
+        Me.Line322.Tag = ""
+        Me.Line322.Top = 2.083333E-02!
+        Me.Line322.Width = 8.0!
+        Me.Line322.X1 = 0!
+        Me.Line322.X2 = 8.0!
+        Me.Line322.Y1 = 2.083333E-02!
+        Me.Line322.Y2 = 2.083333E-02!
+        '
+        'Label352
+        '
+        Me.Label352.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label352.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label352.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label352.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label352.Height = 0.1666667!
+        Me.Label352.HyperLink = Nothing
+        Me.Label352.Left = 6.125!
+        Me.Label352.Name = "Label352"
+        Me.Label352.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label352.Tag = "DetachedLabel"
+        Me.Label352.Text = " $ Co-Pay"
+        Me.Label352.Top = 0.2083333!
+        Me.Label352.Width = 0.9583333!
+        '
+        'Label353
+        '
+        Me.Label353.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label353.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label353.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label353.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label353.Height = 0.1666667!
+        Me.Label353.HyperLink = Nothing
+        Me.Label353.Left = 6.583333!
+        Me.Label353.Name = "Label353"
+        Me.Label353.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label353.Tag = "DetachedLabel"
+        Me.Label353.Text = " PT"
+        Me.Label353.Top = 0.375!
+        Me.Label353.Width = 0.5!
+        '
+        'Label354
+        '
+        Me.Label354.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label354.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label354.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label354.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label354.Height = 0.1666667!
+        Me.Label354.HyperLink = Nothing
+        Me.Label354.Left = 6.125!
+        Me.Label354.Name = "Label354"
+        Me.Label354.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label354.Tag = "DetachedLabel"
+        Me.Label354.Text = " FT"
+        Me.Label354.Top = 0.375!
+        Me.Label354.Width = 0.4583333!
+        '
+        'Label328
+        '
+        Me.Label328.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label328.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label328.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label328.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label328.Height = 0.3326389!
+        Me.Label328.HyperLink = Nothing
+        Me.Label328.Left = 1.958333!
+        Me.Label328.Name = "Label328"
+        Me.Label328.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label328.Tag = "DetachedLabel"
+        Me.Label328.Text = "Stop" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Time"
+        Me.Label328.Top = 0.2083333!
+        Me.Label328.Width = 0.5409721!
+        '
+        'Label330
+        '
+        Me.Label330.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label330.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label330.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label330.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label330.Height = 0.3326389!
+        Me.Label330.HyperLink = Nothing
+        Me.Label330.Left = 1.416667!
+        Me.Label330.Name = "Label330"
+        Me.Label330.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label330.Tag = "DetachedLabel"
+        Me.Label330.Text = "Start" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Time"
+        Me.Label330.Top = 0.2083333!
+        Me.Label330.Width = 0.5409721!
+        '
+        'Label331
+        '
+        Me.Label331.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label331.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label331.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label331.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label331.Height = 0.3326389!
+        Me.Label331.HyperLink = Nothing
+        Me.Label331.Left = 2.5!
+        Me.Label331.Name = "Label331"
+        Me.Label331.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label331.Tag = "DetachedLabel"
+        Me.Label331.Text = "Daily" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Hrs"
+        Me.Label331.Top = 0.2083333!
+        Me.Label331.Width = 0.3326389!
+        '
+        'Label333
+        '
+        Me.Label333.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label333.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label333.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label333.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label333.Height = 0.1659722!
+        Me.Label333.HyperLink = Nothing
+        Me.Label333.Left = 0.25!
+        Me.Label333.Name = "Label333"
+        Me.Label333.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label333.Tag = "DetachedLabel"
+        Me.Label333.Text = "Days"
+        Me.Label333.Top = 0.2083333!
+        Me.Label333.Width = 1.166667!
+        '
+        'Label335
+        '
+        Me.Label335.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label335.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label335.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label335.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label335.Height = 0.1666667!
+        Me.Label335.HyperLink = Nothing
+        Me.Label335.Left = 0.25!
+        Me.Label335.Name = "Label335"
+        Me.Label335.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label335.Tag = "DetachedLabel"
+        Me.Label335.Text = "S"
+        Me.Label335.Top = 0.375!
+        Me.Label335.Width = 0.1666667!
+        '
+        'Label341
+        '
+        Me.Label341.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label341.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label341.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label341.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label341.Height = 0.1666667!
+        Me.Label341.HyperLink = Nothing
+        Me.Label341.Left = 0.4166667!
+        Me.Label341.Name = "Label341"
+        Me.Label341.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label341.Tag = "DetachedLabel"
+        Me.Label341.Text = "M"
+        Me.Label341.Top = 0.375!
+        Me.Label341.Width = 0.1666667!
+        '
+        'Label342
+        '
+        Me.Label342.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label342.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label342.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label342.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label342.Height = 0.1666667!
+        Me.Label342.HyperLink = Nothing
+        Me.Label342.Left = 0.5833333!
+        Me.Label342.Name = "Label342"
+        Me.Label342.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label342.Tag = "DetachedLabel"
+        Me.Label342.Text = "T"
+        Me.Label342.Top = 0.375!
+        Me.Label342.Width = 0.1666667!
+        '
+        'Label343
+        '
+        Me.Label343.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label343.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label343.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label343.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label343.Height = 0.1666667!
+        Me.Label343.HyperLink = Nothing
+        Me.Label343.Left = 0.75!
+        Me.Label343.Name = "Label343"
+        Me.Label343.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label343.Tag = "DetachedLabel"
+        Me.Label343.Text = "W"
+        Me.Label343.Top = 0.375!
+        Me.Label343.Width = 0.1666667!
+        '
+        'Label344
+        '
+        Me.Label344.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label344.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label344.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label344.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label344.Height = 0.1666667!
+        Me.Label344.HyperLink = Nothing
+        Me.Label344.Left = 0.9166667!
+        Me.Label344.Name = "Label344"
+        Me.Label344.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label344.Tag = "DetachedLabel"
+        Me.Label344.Text = "T"
+        Me.Label344.Top = 0.375!
+        Me.Label344.Width = 0.1666667!
+        '
+        'Label345
+        '
+        Me.Label345.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label345.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label345.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label345.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label345.Height = 0.1666667!
+        Me.Label345.HyperLink = Nothing
+        Me.Label345.Left = 1.083333!
+        Me.Label345.Name = "Label345"
+        Me.Label345.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label345.Tag = "DetachedLabel"
+        Me.Label345.Text = "F"
+        Me.Label345.Top = 0.375!
+        Me.Label345.Width = 0.1666667!
+        '
+        'Label346
+        '
+        Me.Label346.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label346.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label346.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label346.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label346.Height = 0.1666667!
+        Me.Label346.HyperLink = Nothing
+        Me.Label346.Left = 1.25!
+        Me.Label346.Name = "Label346"
+        Me.Label346.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label346.Tag = "DetachedLabel"
+        Me.Label346.Text = "S"
+        Me.Label346.Top = 0.375!
+        Me.Label346.Width = 0.1666667!
+        '
+        'Label371
+        '
+        Me.Label371.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label371.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label371.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label371.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label371.Height = 0.3326389!
+        Me.Label371.HyperLink = Nothing
+        Me.Label371.Left = 3.166667!
+        Me.Label371.Name = "Label371"
+        Me.Label371.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label371.Tag = "DetachedLabel"
+        Me.Label371.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "AH"
+        Me.Label371.Top = 0.2083333!
+        Me.Label371.Width = 0.2076389!
+        '
+        'Label373
+        '
+        Me.Label373.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label373.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label373.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label373.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label373.Height = 0.3326389!
+        Me.Label373.HyperLink = Nothing
+        Me.Label373.Left = 3.375!
+        Me.Label373.Name = "Label373"
+        Me.Label373.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label373.Tag = "DetachedLabel"
+        Me.Label373.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "W"
+        Me.Label373.Top = 0.2083333!
+        Me.Label373.Width = 0.2076389!
+        '
+        'Label375
+        '
+        Me.Label375.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label375.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label375.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label375.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label375.Height = 0.3326389!
+        Me.Label375.HyperLink = Nothing
+        Me.Label375.Left = 3.583333!
+        Me.Label375.Name = "Label375"
+        Me.Label375.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label375.Tag = "DetachedLabel"
+        Me.Label375.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SN"
+        Me.Label375.Top = 0.2083333!
+        Me.Label375.Width = 0.2076389!
+        '
+        'Label377
+        '
+        Me.Label377.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label377.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label377.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label377.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label377.Height = 0.3326389!
+        Me.Label377.HyperLink = Nothing
+        Me.Label377.Left = 3.791667!
+        Me.Label377.Name = "Label377"
+        Me.Label377.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label377.Tag = "DetachedLabel"
+        Me.Label377.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "EN"
+        Me.Label377.Top = 0.2083333!
+        Me.Label377.Width = 0.2076389!
+        '
+        'Label379
+        '
+        Me.Label379.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label379.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label379.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label379.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label379.Height = 0.3326389!
+        Me.Label379.HyperLink = Nothing
+        Me.Label379.Left = 4.0!
+        Me.Label379.Name = "Label379"
+        Me.Label379.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label379.Tag = "DetachedLabel"
+        Me.Label379.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "SH"
+        Me.Label379.Top = 0.2083333!
+        Me.Label379.Width = 0.2076389!
+        '
+        'Label381
+        '
+        Me.Label381.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label381.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label381.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label381.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label381.Height = 0.3326389!
+        Me.Label381.HyperLink = Nothing
+        Me.Label381.Left = 7.083333!
+        Me.Label381.Name = "Label381"
+        Me.Label381.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label381.Tag = "DetachedLabel"
+        Me.Label381.Text = "Rt" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Bk"
+        Me.Label381.Top = 0.2083333!
+        Me.Label381.Width = 0.2076389!
+        '
+        'Label383
+        '
+        Me.Label383.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Height = 0.1659722!
+        Me.Label383.HyperLink = Nothing
+        Me.Label383.Left = 7.291667!
+        Me.Label383.Name = "Label383"
+        Me.Label383.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label383.Tag = "DetachedLabel"
+        Me.Label383.Text = "B"
+        Me.Label383.Top = 0.375!
+        Me.Label383.Width = 0.1659722!
+        '
+        'Label385
+        '
+        Me.Label385.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Height = 0.1659722!
+        Me.Label385.HyperLink = Nothing
+        Me.Label385.Left = 7.458333!
+        Me.Label385.Name = "Label385"
+        Me.Label385.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label385.Tag = "DetachedLabel"
+        Me.Label385.Text = "L"
+        Me.Label385.Top = 0.375!
+        Me.Label385.Width = 0.1659722!
+        '
+        'Label387
+        '
+        Me.Label387.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Height = 0.1659722!
+        Me.Label387.HyperLink = Nothing
+        Me.Label387.Left = 7.625!
+        Me.Label387.Name = "Label387"
+        Me.Label387.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label387.Tag = "DetachedLabel"
+        Me.Label387.Text = "S"
+        Me.Label387.Top = 0.375!
+        Me.Label387.Width = 0.1659722!
+        '
+        'Label389
+        '
+        Me.Label389.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label389.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label389.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label389.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label389.Height = 0.1666667!
+        Me.Label389.HyperLink = Nothing
+        Me.Label389.Left = 7.291667!
+        Me.Label389.Name = "Label389"
+        Me.Label389.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label389.Tag = "DetachedLabel"
+        Me.Label389.Text = "Meals"
+        Me.Label389.Top = 0.2083333!
+        Me.Label389.Width = 0.7083333!
+        '
+        'Line325
+        '
+        Me.Line325.Height = 0.5416667!
+        Me.Line325.Left = 8.0!
+        Me.Line325.LineWeight = 2.0!
+        Me.Line325.Name = "Line325"
+        Me.Line325.Tag = ""
+        Me.Line325.Top = 0!
+        Me.Line325.Width = 0.0!
+        Me.Line325.X1 = 8.0!
+        Me.Line325.X2 = 8.0!
+        Me.Line325.Y1 = 0!
+        Me.Line325.Y2 = 0.5416667!
+        '
+        'Label337
+        '
+        Me.Label337.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label337.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label337.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label337.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label337.Height = 0.3333333!
+        Me.Label337.HyperLink = Nothing
+        Me.Label337.Left = 4.666667!
+        Me.Label337.Name = "Label337"
+        Me.Label337.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label337.Tag = "DetachedLabel"
+        Me.Label337.Text = "Prog" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Code"
+        Me.Label337.Top = 0.2083333!
+        Me.Label337.Width = 0.375!
+        '
+        'Label329
+        '
+        Me.Label329.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label329.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label329.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label329.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label329.Height = 0.1666667!
+        Me.Label329.HyperLink = Nothing
+        Me.Label329.Left = 7.791667!
+        Me.Label329.Name = "Label329"
+        Me.Label329.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label329.Tag = "DetachedLabel"
+        Me.Label329.Text = "D"
+        Me.Label329.Top = 0.375!
+        Me.Label329.Width = 0.2076389!
+        '
+        'Line320
+        '
+        Me.Line320.Height = 0.5416667!
+        Me.Line320.Left = 0!
+        Me.Line320.LineWeight = 2.0!
+        Me.Line320.Name = "Line320"
+        Me.Line320.Tag = ""
+        Me.Line320.Top = 0!
+        Me.Line320.Width = 0.0!
+        Me.Line320.X1 = 0!
+        Me.Line320.X2 = 0!
+        Me.Line320.Y1 = 0!
+        Me.Line320.Y2 = 0.5416667!
+        '
+        'Label429
+        '
+        Me.Label429.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label429.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label429.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label429.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label429.Height = 0.3326389!
+        Me.Label429.HyperLink = Nothing
+        Me.Label429.Left = 0!
+        Me.Label429.Name = "Label429"
+        Me.Label429.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se" &
+    "t: 1"
+        Me.Label429.Tag = ""
+        Me.Label429.Text = Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "V"
+        Me.Label429.Top = 0.2083333!
+        Me.Label429.Width = 0.25!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 0!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.541!
+        Me.Line2.Width = 8.0!
+        Me.Line2.X1 = 0!
+        Me.Line2.X2 = 8.0!
+        Me.Line2.Y1 = 0.541!
+        Me.Line2.Y2 = 0.541!
+        '
+        'ScheduleTypeFooter
+        '
+        Me.ScheduleTypeFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtTotalHours, Me.Line369, Me.Line324, Me.lblRateTypeCodes, Me.Line1})
+        Me.ScheduleTypeFooter.Height = 0.5417!
+        Me.ScheduleTypeFooter.Name = "ScheduleTypeFooter"
+        '
+        'txtTotalHours
+        '
+        Me.txtTotalHours.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtTotalHours.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtTotalHours.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtTotalHours.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtTotalHours.DataField = "TotalHours"
+        Me.txtTotalHours.Height = 0.1666667!
+        Me.txtTotalHours.Left = 2.833333!
+        Me.txtTotalHours.Name = "txtTotalHours"
+        Me.txtTotalHours.OutputFormat = resources.GetString("txtTotalHours.OutputFormat")
+        Me.txtTotalHours.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+    "align: right; ddo-char-set: 1"
+        Me.txtTotalHours.Tag = ""
+        Me.txtTotalHours.Text = "TotalHours"
+        Me.txtTotalHours.Top = 0!
+        Me.txtTotalHours.Width = 0.3333333!
+        '
+        'Line369
+        '
+        Me.Line369.Height = 0.0!
+        Me.Line369.Left = 0!
+        Me.Line369.LineWeight = 3.0!
+        Me.Line369.Name = "Line369"
+        Me.Line369.Tag = ""
+        Me.Line369.Top = 0.5!
+        Me.Line369.Width = 8.0!
+        Me.Line369.X1 = 0!
+        Me.Line369.X2 = 8.0!
+        Me.Line369.Y1 = 0.5!
+        Me.Line369.Y2 = 0.5!
+        '
+        'Line324
+        '
+        Me.Line324.Height = 0.5!
+        Me.Line324.Left = 8.0!
+        Me.Line324.LineWeight = 2.0!
+        Me.Line324.Name = "Line324"
+        Me.Line324.Tag = ""
+        Me.Line324.Top = 0!
+        Me.Line324.Width = 0.0!
+        Me.Line324.X1 = 8.0!
+        Me.Line324.X2 = 8.0!
+        Me.Line324.Y1 = 0!
+        Me.Line324.Y2 = 0.5!
+        '
+        'lblRateTypeCodes
+        '
+        Me.lblRateTypeCodes.Height = 0.1666667!
+        Me.lblRateTypeCodes.HyperLink = Nothing
+        Me.lblRateTypeCodes.Left = 4.166668E-02!
+        Me.lblRateTypeCodes.Name = "lblRateTypeCodes"
+        Me.lblRateTypeCodes.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.lblRateTypeCodes.Tag = "DetachedLabel"
+        Me.lblRateTypeCodes.Text = "* Rate Type Codes: Hourly (H), Daily (D), Weekly (W), Monthly (M)"
+        Me.lblRateTypeCodes.Top = 0.25!
+        Me.lblRateTypeCodes.Width = 3.958333!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.5!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Tag = ""
+        Me.Line1.Top = 0!
+        Me.Line1.Width = 0.0!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 0!
+        Me.Line1.Y1 = 0!
+        Me.Line1.Y2 = 0.5!
+        '
+        'ProviderIDHeader
+        '
+        Me.ProviderIDHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtAgencyName, Me.txtAgencyAddress1, Me.txtAgencyCSZ, Me.txtAgencyPhoneExtension, Me.Label32, Me.Label33, Me.txtParentName, Me.txtAddress1, Me.Label134, Me.txtFamilyID, Me.lblCertificateRedeemable, Me.Line147, Me.Line148, Me.Line149, Me.lblCertificateNontransferrable, Me.lblCertificate, Me.Line263, Me.txtSpecialist, Me.Label125, Me.Line153, Me.txtFullTimeFee, Me.txtPartTimeFee, Me.Label452, Me.Line453, Me.Line454, Me.Label449, Me.Label451, Me.lblAgreement, Me.lblAgreementRedeemable, Me.lblAgreementNontransferrable, Me.FeeRateType, Me.LogoImage})
+        Me.ProviderIDHeader.DataField = "ProviderID"
+        Me.ProviderIDHeader.Height = 2.584!
+        Me.ProviderIDHeader.Name = "ProviderIDHeader"
+        '
+        'txtAgencyName
+        '
+        Me.txtAgencyName.DataField = "AgencyName"
+        Me.txtAgencyName.Height = 0.2916667!
+        Me.txtAgencyName.Left = 0!
+        Me.txtAgencyName.Name = "txtAgencyName"
+        Me.txtAgencyName.Style = "color: Black; font-size: 12pt; font-weight: normal; text-align: center; ddo-char-" &
+    "set: 1"
+        Me.txtAgencyName.Tag = ""
+        Me.txtAgencyName.Text = "AgencyName"
+        Me.txtAgencyName.Top = 0!
+        Me.txtAgencyName.Width = 7.958333!
+        '
+        'txtAgencyAddress1
+        '
+        Me.txtAgencyAddress1.DataField = "Address1"
+        Me.txtAgencyAddress1.Height = 0.2916667!
+        Me.txtAgencyAddress1.Left = 0!
+        Me.txtAgencyAddress1.Name = "txtAgencyAddress1"
+        Me.txtAgencyAddress1.Style = "color: Black; font-size: 12pt; font-weight: normal; text-align: center; ddo-char-" &
+    "set: 1"
+        Me.txtAgencyAddress1.Tag = ""
+        Me.txtAgencyAddress1.Text = "Address1"
+        Me.txtAgencyAddress1.Top = 0.2916667!
+        Me.txtAgencyAddress1.Width = 7.958333!
+        '
+        'txtAgencyCSZ
+        '
+        Me.txtAgencyCSZ.DataField = "AgencyCSZ"
+        Me.txtAgencyCSZ.Height = 0.2916667!
+        Me.txtAgencyCSZ.Left = 0!
+        Me.txtAgencyCSZ.Name = "txtAgencyCSZ"
+        Me.txtAgencyCSZ.Style = "color: Black; font-size: 12pt; font-weight: normal; text-align: center; ddo-char-" &
+    "set: 1"
+        Me.txtAgencyCSZ.Tag = ""
+        Me.txtAgencyCSZ.Text = "AgencyCSZ"
+        Me.txtAgencyCSZ.Top = 0.5833333!
+        Me.txtAgencyCSZ.Width = 7.958333!
+        '
+        'txtAgencyPhoneExtension
+        '
+        Me.txtAgencyPhoneExtension.DataField = "AgencyPhoneExtension"
+        Me.txtAgencyPhoneExtension.Height = 0.25!
+        Me.txtAgencyPhoneExtension.Left = 0!
+        Me.txtAgencyPhoneExtension.Name = "txtAgencyPhoneExtension"
+        Me.txtAgencyPhoneExtension.Style = "color: Black; font-size: 12pt; font-weight: normal; text-align: center; ddo-char-" &
+    "set: 1"
+        Me.txtAgencyPhoneExtension.Tag = ""
+        Me.txtAgencyPhoneExtension.Text = "AgencyPhoneExtension"
+        Me.txtAgencyPhoneExtension.Top = 0.875!
+        Me.txtAgencyPhoneExtension.Width = 7.958333!
+        '
+        'Label32
+        '
+        Me.Label32.Height = 0.1770833!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 0!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label32.Tag = ""
+        Me.Label32.Text = "Parent Name:"
+        Me.Label32.Top = 1.854!
+        Me.Label32.Width = 5.604167!
+        '
+        'Label33
+        '
+        Me.Label33.Height = 0.1666667!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 0!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label33.Tag = ""
+        Me.Label33.Text = "Parent's Address:"
+        Me.Label33.Top = 2.083!
+        Me.Label33.Width = 7.4375!
+        '
+        'txtParentName
+        '
+        Me.txtParentName.DataField = "FamilyName"
+        Me.txtParentName.Height = 0.15625!
+        Me.txtParentName.Left = 0.875!
+        Me.txtParentName.Name = "txtParentName"
+        Me.txtParentName.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtParentName.Tag = "Source=ParentName"
+        Me.txtParentName.Text = "FamilyName"
+        Me.txtParentName.Top = 1.854!
+        Me.txtParentName.Width = 4.708333!
+        '
+        'txtAddress1
+        '
+        Me.txtAddress1.DataField = "ParentAddress"
+        Me.txtAddress1.Height = 0.15625!
+        Me.txtAddress1.Left = 1.041667!
+        Me.txtAddress1.Name = "txtAddress1"
+        Me.txtAddress1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAddress1.Tag = "Source=ParentAddress"
+        Me.txtAddress1.Text = "ParentAddress"
+        Me.txtAddress1.Top = 2.083!
+        Me.txtAddress1.Width = 6.375!
+        '
+        'Label134
+        '
+        Me.Label134.Height = 0.1666667!
+        Me.Label134.HyperLink = Nothing
+        Me.Label134.Left = 5.708333!
+        Me.Label134.Name = "Label134"
+        Me.Label134.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label134.Tag = ""
+        Me.Label134.Text = "Family ID:"
+        Me.Label134.Top = 1.854!
+        Me.Label134.Width = 0.625!
+        '
+        'txtFamilyID
+        '
+        Me.txtFamilyID.DataField = "FamilyID"
+        Me.txtFamilyID.Height = 0.15625!
+        Me.txtFamilyID.Left = 6.333333!
+        Me.txtFamilyID.Name = "txtFamilyID"
+        Me.txtFamilyID.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtFamilyID.Tag = ""
+        Me.txtFamilyID.Text = "FamilyID"
+        Me.txtFamilyID.Top = 1.854!
+        Me.txtFamilyID.Width = 1.072917!
+        '
+        'lblCertificateRedeemable
+        '
+        Me.lblCertificateRedeemable.Height = 0.1770833!
+        Me.lblCertificateRedeemable.HyperLink = Nothing
+        Me.lblCertificateRedeemable.Left = 0!
+        Me.lblCertificateRedeemable.Name = "lblCertificateRedeemable"
+        Me.lblCertificateRedeemable.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-se" &
+    "t: 1"
+        Me.lblCertificateRedeemable.Tag = ""
+        Me.lblCertificateRedeemable.Text = "This certificate is redeemable for child care services only for the time indicat" &
+    "ed and for the child listed on this certificate."
+        Me.lblCertificateRedeemable.Top = 1.458!
+        Me.lblCertificateRedeemable.Width = 7.458333!
+        '
+        'Line147
+        '
+        Me.Line147.Height = 0.0!
+        Me.Line147.Left = 0.8854167!
+        Me.Line147.LineWeight = 0.0!
+        Me.Line147.Name = "Line147"
+        Me.Line147.Tag = ""
+        Me.Line147.Top = 2.01025!
+        Me.Line147.Width = 4.697223!
+        Me.Line147.X1 = 0.8854167!
+        Me.Line147.X2 = 5.582639!
+        Me.Line147.Y1 = 2.01025!
+        Me.Line147.Y2 = 2.01025!
+        '
+        'Line148
+        '
+        Me.Line148.Height = 0.0!
+        Me.Line148.Left = 6.333333!
+        Me.Line148.LineWeight = 0.0!
+        Me.Line148.Name = "Line148"
+        Me.Line148.Tag = ""
+        Me.Line148.Top = 2.01025!
+        Me.Line148.Width = 1.083334!
+        Me.Line148.X1 = 6.333333!
+        Me.Line148.X2 = 7.416667!
+        Me.Line148.Y1 = 2.01025!
+        Me.Line148.Y2 = 2.01025!
+        '
+        'Line149
+        '
+        Me.Line149.Height = 0.0!
+        Me.Line149.Left = 1.0!
+        Me.Line149.LineWeight = 0.0!
+        Me.Line149.Name = "Line149"
+        Me.Line149.Tag = ""
+        Me.Line149.Top = 2.23925!
+        Me.Line149.Width = 6.416667!
+        Me.Line149.X1 = 1.0!
+        Me.Line149.X2 = 7.416667!
+        Me.Line149.Y1 = 2.23925!
+        Me.Line149.Y2 = 2.23925!
+        '
+        'lblCertificateNontransferrable
+        '
+        Me.lblCertificateNontransferrable.Height = 0.1666667!
+        Me.lblCertificateNontransferrable.HyperLink = Nothing
+        Me.lblCertificateNontransferrable.Left = 0!
+        Me.lblCertificateNontransferrable.Name = "lblCertificateNontransferrable"
+        Me.lblCertificateNontransferrable.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left; ddo-char-set: " &
+    "1"
+        Me.lblCertificateNontransferrable.Tag = ""
+        Me.lblCertificateNontransferrable.Text = "This certificate is non-transferrable"
+        Me.lblCertificateNontransferrable.Top = 1.624667!
+        Me.lblCertificateNontransferrable.Width = 2.208333!
+        '
+        'lblCertificate
+        '
+        Me.lblCertificate.Height = 0.25!
+        Me.lblCertificate.HyperLink = Nothing
+        Me.lblCertificate.Left = 0!
+        Me.lblCertificate.Name = "lblCertificate"
+        Me.lblCertificate.Style = "color: Black; font-size: 16pt; font-weight: bold; text-align: center"
+        Me.lblCertificate.Tag = ""
+        Me.lblCertificate.Text = "CHILD CARE CERTIFICATE" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "            "
+        Me.lblCertificate.Top = 1.208333!
+        Me.lblCertificate.Width = 8.0!
+        '
+        'Line263
+        '
+        Me.Line263.Height = 0.0!
+        Me.Line263.Left = 0!
+        Me.Line263.LineWeight = 3.0!
+        Me.Line263.Name = "Line263"
+        Me.Line263.Tag = ""
+        Me.Line263.Top = 1.208333!
+        Me.Line263.Width = 8.0!
+        Me.Line263.X1 = 0!
+        Me.Line263.X2 = 8.0!
+        Me.Line263.Y1 = 1.208333!
+        Me.Line263.Y2 = 1.208333!
+        '
+        'txtSpecialist
+        '
+        Me.txtSpecialist.DataField = "SpecialistName"
+        Me.txtSpecialist.Height = 0.15625!
+        Me.txtSpecialist.Left = 6.0!
+        Me.txtSpecialist.Name = "txtSpecialist"
+        Me.txtSpecialist.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtSpecialist.Tag = ""
+        Me.txtSpecialist.Text = "SpecialistName"
+        Me.txtSpecialist.Top = 0.9583333!
+        Me.txtSpecialist.Width = 1.541667!
+        '
+        'Label125
+        '
+        Me.Label125.Height = 0.15625!
+        Me.Label125.HyperLink = Nothing
+        Me.Label125.Left = 5.416667!
+        Me.Label125.Name = "Label125"
+        Me.Label125.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label125.Tag = ""
+        Me.Label125.Text = "Specialist:"
+        Me.Label125.Top = 0.9583333!
+        Me.Label125.Width = 0.5416667!
+        '
+        'Line153
+        '
+        Me.Line153.Height = 0.0!
+        Me.Line153.Left = 6.0!
+        Me.Line153.LineWeight = 0.0!
+        Me.Line153.Name = "Line153"
+        Me.Line153.Tag = ""
+        Me.Line153.Top = 1.125!
+        Me.Line153.Width = 1.552083!
+        Me.Line153.X1 = 6.0!
+        Me.Line153.X2 = 7.552083!
+        Me.Line153.Y1 = 1.125!
+        Me.Line153.Y2 = 1.125!
+        '
+        'txtFullTimeFee
+        '
+        Me.txtFullTimeFee.DataField = "FullTimeFee"
+        Me.txtFullTimeFee.Height = 0.1666667!
+        Me.txtFullTimeFee.Left = 2.271!
+        Me.txtFullTimeFee.Name = "txtFullTimeFee"
+        Me.txtFullTimeFee.OutputFormat = resources.GetString("txtFullTimeFee.OutputFormat")
+        Me.txtFullTimeFee.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtFullTimeFee.Tag = ""
+        Me.txtFullTimeFee.Text = "FullTimeFee"
+        Me.txtFullTimeFee.Top = 2.323!
+        Me.txtFullTimeFee.Width = 0.5!
+        '
+        'txtPartTimeFee
+        '
+        Me.txtPartTimeFee.DataField = "PartTimeFee"
+        Me.txtPartTimeFee.Height = 0.1666667!
+        Me.txtPartTimeFee.Left = 3.583!
+        Me.txtPartTimeFee.Name = "txtPartTimeFee"
+        Me.txtPartTimeFee.OutputFormat = resources.GetString("txtPartTimeFee.OutputFormat")
+        Me.txtPartTimeFee.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtPartTimeFee.Tag = ""
+        Me.txtPartTimeFee.Text = "PartTimeFee"
+        Me.txtPartTimeFee.Top = 2.323!
+        Me.txtPartTimeFee.Width = 0.5!
+        '
+        'Label452
+        '
+        Me.Label452.Height = 0.1666667!
+        Me.Label452.HyperLink = Nothing
+        Me.Label452.Left = 0!
+        Me.Label452.Name = "Label452"
+        Me.Label452.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label452.Tag = ""
+        Me.Label452.Text = "Family Fees:"
+        Me.Label452.Top = 2.323!
+        Me.Label452.Width = 0.875!
+        '
+        'Line453
+        '
+        Me.Line453.Height = 0.0!
+        Me.Line453.Left = 2.271!
+        Me.Line453.LineWeight = 0.0!
+        Me.Line453.Name = "Line453"
+        Me.Line453.Tag = ""
+        Me.Line453.Top = 2.489666!
+        Me.Line453.Width = 0.5!
+        Me.Line453.X1 = 2.271!
+        Me.Line453.X2 = 2.771!
+        Me.Line453.Y1 = 2.489666!
+        Me.Line453.Y2 = 2.489666!
+        '
+        'Line454
+        '
+        Me.Line454.Height = 0.0!
+        Me.Line454.Left = 3.583!
+        Me.Line454.LineWeight = 0.0!
+        Me.Line454.Name = "Line454"
+        Me.Line454.Tag = ""
+        Me.Line454.Top = 2.489666!
+        Me.Line454.Width = 0.5000002!
+        Me.Line454.X1 = 3.583!
+        Me.Line454.X2 = 4.083!
+        Me.Line454.Y1 = 2.489666!
+        Me.Line454.Y2 = 2.489666!
+        '
+        'Label449
+        '
+        Me.Label449.Height = 0.1666667!
+        Me.Label449.HyperLink = Nothing
+        Me.Label449.Left = 0.875!
+        Me.Label449.Name = "Label449"
+        Me.Label449.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label449.Tag = ""
+        Me.Label449.Text = "Full Time"
+        Me.Label449.Top = 2.323!
+        Me.Label449.Width = 0.6250001!
+        '
+        'Label451
+        '
+        Me.Label451.Height = 0.1666667!
+        Me.Label451.HyperLink = Nothing
+        Me.Label451.Left = 2.896!
+        Me.Label451.Name = "Label451"
+        Me.Label451.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label451.Tag = ""
+        Me.Label451.Text = "Part Time:"
+        Me.Label451.Top = 2.323!
+        Me.Label451.Width = 0.6666667!
+        '
+        'lblAgreement
+        '
+        Me.lblAgreement.Height = 0.25!
+        Me.lblAgreement.HyperLink = Nothing
+        Me.lblAgreement.Left = 0!
+        Me.lblAgreement.Name = "lblAgreement"
+        Me.lblAgreement.Style = "color: Black; font-size: 16pt; font-weight: bold; text-align: center"
+        Me.lblAgreement.Tag = ""
+        Me.lblAgreement.Text = "CHILD CARE AGREEMENT" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.lblAgreement.Top = 1.208333!
+        Me.lblAgreement.Width = 8.0!
+        '
+        'lblAgreementRedeemable
+        '
+        Me.lblAgreementRedeemable.Height = 0.1770833!
+        Me.lblAgreementRedeemable.HyperLink = Nothing
+        Me.lblAgreementRedeemable.Left = 0!
+        Me.lblAgreementRedeemable.Name = "lblAgreementRedeemable"
+        Me.lblAgreementRedeemable.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-se" &
+    "t: 1"
+        Me.lblAgreementRedeemable.Tag = ""
+        Me.lblAgreementRedeemable.Text = "This agreement is redeemable for child care services only for the time indicated" &
+    " and for the child listed on this certificate."
+        Me.lblAgreementRedeemable.Top = 1.458!
+        Me.lblAgreementRedeemable.Width = 7.458333!
+        '
+        'lblAgreementNontransferrable
+        '
+        Me.lblAgreementNontransferrable.Height = 0.1666667!
+        Me.lblAgreementNontransferrable.HyperLink = Nothing
+        Me.lblAgreementNontransferrable.Left = 0!
+        Me.lblAgreementNontransferrable.Name = "lblAgreementNontransferrable"
+        Me.lblAgreementNontransferrable.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left; ddo-char-set: " &
+    "1"
+        Me.lblAgreementNontransferrable.Tag = ""
+        Me.lblAgreementNontransferrable.Text = "This agreement is non-transferrable"
+        Me.lblAgreementNontransferrable.Top = 1.624667!
+        Me.lblAgreementNontransferrable.Width = 2.208333!
+        '
+        'FeeRateType
+        '
+        Me.FeeRateType.DataField = "FeeRateType"
+        Me.FeeRateType.Height = 0.1666667!
+        Me.FeeRateType.HyperLink = Nothing
+        Me.FeeRateType.Left = 1.5!
+        Me.FeeRateType.Name = "FeeRateType"
+        Me.FeeRateType.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.FeeRateType.Tag = ""
+        Me.FeeRateType.Text = "FeeRateType"
+        Me.FeeRateType.Top = 2.323!
+        Me.FeeRateType.Width = 0.7080001!
+        '
+        'LogoImage
+        '
+        Me.LogoImage.Height = 1.125!
+        Me.LogoImage.HyperLink = Nothing
+        Me.LogoImage.ImageData = Nothing
+        Me.LogoImage.Left = 0!
+        Me.LogoImage.Name = "LogoImage"
+        Me.LogoImage.SizeMode = GrapeCity.ActiveReports.SectionReportModel.SizeModes.Zoom
+        Me.LogoImage.Top = 0!
+        Me.LogoImage.Width = 1.407!
+        '
+        'ProviderIDFooter
+        '
+        Me.ProviderIDFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtProviderPayeeName, Me.Label175, Me.txtProviderAddress, Me.Label178, Me.txtProviderID, Me.Line180, Me.Line182, Me.Label216, Me.txtProviderType, Me.Line241, Me.subText, Me.txtProviderTypeID, Me.txtProviderPayeeNameLabel})
+        Me.ProviderIDFooter.Height = 1.166!
+        Me.ProviderIDFooter.Name = "ProviderIDFooter"
+        Me.ProviderIDFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
+        '
+        'txtProviderPayeeName
+        '
+        Me.txtProviderPayeeName.DataField = "ProviderPayeeName"
+        Me.txtProviderPayeeName.Height = 0.15625!
+        Me.txtProviderPayeeName.Left = 0.9895833!
+        Me.txtProviderPayeeName.Name = "txtProviderPayeeName"
+        Me.txtProviderPayeeName.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtProviderPayeeName.Tag = "Source=ParentName"
+        Me.txtProviderPayeeName.Text = "ProviderPayeeName"
+        Me.txtProviderPayeeName.Top = 0!
+        Me.txtProviderPayeeName.Width = 4.59375!
+        '
+        'Label175
+        '
+        Me.Label175.Height = 0.1770833!
+        Me.Label175.HyperLink = Nothing
+        Me.Label175.Left = 0!
+        Me.Label175.Name = "Label175"
+        Me.Label175.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label175.Tag = ""
+        Me.Label175.Text = "Provider Address:"
+        Me.Label175.Top = 0.239!
+        Me.Label175.Width = 7.4375!
+        '
+        'txtProviderAddress
+        '
+        Me.txtProviderAddress.DataField = "ProviderAddress"
+        Me.txtProviderAddress.Height = 0.15625!
+        Me.txtProviderAddress.Left = 1.145833!
+        Me.txtProviderAddress.Name = "txtProviderAddress"
+        Me.txtProviderAddress.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtProviderAddress.Tag = ""
+        Me.txtProviderAddress.Text = "ProviderAddress"
+        Me.txtProviderAddress.Top = 0.239!
+        Me.txtProviderAddress.Width = 6.1875!
+        '
+        'Label178
+        '
+        Me.Label178.Height = 0.1770833!
+        Me.Label178.HyperLink = Nothing
+        Me.Label178.Left = 5.625!
+        Me.Label178.Name = "Label178"
+        Me.Label178.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label178.Tag = ""
+        Me.Label178.Text = "Provider ID:"
+        Me.Label178.Top = 0.0104166!
+        Me.Label178.Width = 1.84375!
+        '
+        'txtProviderID
+        '
+        Me.txtProviderID.DataField = "ProviderID"
+        Me.txtProviderID.Height = 0.15625!
+        Me.txtProviderID.Left = 6.375!
+        Me.txtProviderID.Name = "txtProviderID"
+        Me.txtProviderID.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtProviderID.Tag = ""
+        Me.txtProviderID.Text = "ProviderID"
+        Me.txtProviderID.Top = 0.0104166!
+        Me.txtProviderID.Width = 1.072917!
+        '
+        'Line180
+        '
+        Me.Line180.Height = 0.0!
+        Me.Line180.Left = 0.969!
+        Me.Line180.LineWeight = 0.0!
+        Me.Line180.Name = "Line180"
+        Me.Line180.Tag = ""
+        Me.Line180.Top = 0.156!
+        Me.Line180.Width = 4.614583!
+        Me.Line180.X1 = 0.969!
+        Me.Line180.X2 = 5.583583!
+        Me.Line180.Y1 = 0.156!
+        Me.Line180.Y2 = 0.156!
+        '
+        'Line182
+        '
+        Me.Line182.Height = 0.0!
+        Me.Line182.Left = 1.09375!
+        Me.Line182.LineWeight = 0.0!
+        Me.Line182.Name = "Line182"
+        Me.Line182.Tag = ""
+        Me.Line182.Top = 0.39525!
+        Me.Line182.Width = 6.354167!
+        Me.Line182.X1 = 1.09375!
+        Me.Line182.X2 = 7.447917!
+        Me.Line182.Y1 = 0.39525!
+        Me.Line182.Y2 = 0.39525!
+        '
+        'Label216
+        '
+        Me.Label216.Height = 0.1770833!
+        Me.Label216.HyperLink = Nothing
+        Me.Label216.Left = 0!
+        Me.Label216.Name = "Label216"
+        Me.Label216.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label216.Tag = ""
+        Me.Label216.Text = "Type of care:"
+        Me.Label216.Top = 0.4890001!
+        Me.Label216.Width = 5.604167!
+        '
+        'txtProviderType
+        '
+        Me.txtProviderType.DataField = "ProviderType"
+        Me.txtProviderType.Height = 0.15625!
+        Me.txtProviderType.Left = 0.875!
+        Me.txtProviderType.Name = "txtProviderType"
+        Me.txtProviderType.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtProviderType.Tag = ""
+        Me.txtProviderType.Text = "ProviderType"
+        Me.txtProviderType.Top = 0.4890001!
+        Me.txtProviderType.Width = 4.708333!
+        '
+        'Line241
+        '
+        Me.Line241.Height = 0.0!
+        Me.Line241.Left = 6.375!
+        Me.Line241.LineWeight = 0.0!
+        Me.Line241.Name = "Line241"
+        Me.Line241.Tag = ""
+        Me.Line241.Top = 0.15625!
+        Me.Line241.Width = 1.083333!
+        Me.Line241.X1 = 6.375!
+        Me.Line241.X2 = 7.458333!
+        Me.Line241.Y1 = 0.15625!
+        Me.Line241.Y2 = 0.15625!
+        '
+        'subText
+        '
+        Me.subText.CloseBorder = False
+        Me.subText.Height = 0.374166!
+        Me.subText.Left = 0!
+        Me.subText.Name = "subText"
+        Me.subText.Report = Nothing
+        Me.subText.ReportName = "CertificateReport_Text"
+        Me.subText.Top = 0.738834!
+        Me.subText.Width = 7.989583!
+        '
+        'txtProviderTypeID
+        '
+        Me.txtProviderTypeID.DataField = "ProviderTypeID"
+        Me.txtProviderTypeID.Height = 0.15625!
+        Me.txtProviderTypeID.Left = 5.666667!
+        Me.txtProviderTypeID.Name = "txtProviderTypeID"
+        Me.txtProviderTypeID.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtProviderTypeID.Tag = ""
+        Me.txtProviderTypeID.Text = "ProviderTypeID"
+        Me.txtProviderTypeID.Top = 0.499417!
+        Me.txtProviderTypeID.Visible = False
+        Me.txtProviderTypeID.Width = 1.34375!
+        '
+        'txtProviderPayeeNameLabel
+        '
+        Me.txtProviderPayeeNameLabel.DataField = "ProviderPayeeLabel"
+        Me.txtProviderPayeeNameLabel.Height = 0.1666667!
+        Me.txtProviderPayeeNameLabel.Left = 0!
+        Me.txtProviderPayeeNameLabel.Name = "txtProviderPayeeNameLabel"
+        Me.txtProviderPayeeNameLabel.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtProviderPayeeNameLabel.Tag = "Source=ParentName"
+        Me.txtProviderPayeeNameLabel.Text = "ProviderPayeeLabel"
+        Me.txtProviderPayeeNameLabel.Top = 0!
+        Me.txtProviderPayeeNameLabel.Width = 0.9375!
+        '
+        'SpecialistLastNameSortHeader
+        '
+        Me.SpecialistLastNameSortHeader.DataField = "SpecialistLastNameSort"
+        Me.SpecialistLastNameSortHeader.Height = 0!
+        Me.SpecialistLastNameSortHeader.Name = "SpecialistLastNameSortHeader"
+        '
+        'SpecialistLastNameSortFooter
+        '
+        Me.SpecialistLastNameSortFooter.Height = 0!
+        Me.SpecialistLastNameSortFooter.Name = "SpecialistLastNameSortFooter"
+        '
+        'SpecialistFirstNameSortHeader
+        '
+        Me.SpecialistFirstNameSortHeader.DataField = "SpecialistFirstNameSort"
+        Me.SpecialistFirstNameSortHeader.Height = 0!
+        Me.SpecialistFirstNameSortHeader.Name = "SpecialistFirstNameSortHeader"
+        '
+        'SpecialistFirstNameSortFooter
+        '
+        Me.SpecialistFirstNameSortFooter.Height = 0!
+        Me.SpecialistFirstNameSortFooter.Name = "SpecialistFirstNameSortFooter"
+        '
+        'ProgramSortHeader
+        '
+        Me.ProgramSortHeader.DataField = "ProgramSort"
+        Me.ProgramSortHeader.Height = 0!
+        Me.ProgramSortHeader.Name = "ProgramSortHeader"
+        '
+        'ProgramSortFooter
+        '
+        Me.ProgramSortFooter.Height = 0!
+        Me.ProgramSortFooter.Name = "ProgramSortFooter"
+        '
+        'ParentLastNameSortHeader
+        '
+        Me.ParentLastNameSortHeader.DataField = "ParentLastNameSort"
+        Me.ParentLastNameSortHeader.Height = 0!
+        Me.ParentLastNameSortHeader.Name = "ParentLastNameSortHeader"
+        '
+        'ParentLastNameSortFooter
+        '
+        Me.ParentLastNameSortFooter.Height = 0!
+        Me.ParentLastNameSortFooter.Name = "ParentLastNameSortFooter"
+        '
+        'ProviderPayeeNameHeader
+        '
+        Me.ProviderPayeeNameHeader.DataField = "ProviderPayeeName"
+        Me.ProviderPayeeNameHeader.Height = 0!
+        Me.ProviderPayeeNameHeader.Name = "ProviderPayeeNameHeader"
+        '
+        'ProviderPayeeNameFooter
+        '
+        Me.ProviderPayeeNameFooter.Height = 0!
+        Me.ProviderPayeeNameFooter.Name = "ProviderPayeeNameFooter"
+        '
+        'LastNameHeader
+        '
+        Me.LastNameHeader.Height = 0!
+        Me.LastNameHeader.Name = "LastNameHeader"
+        '
+        'LastNameFooter
+        '
+        Me.LastNameFooter.Height = 0!
+        Me.LastNameFooter.Name = "LastNameFooter"
+        '
+        'FirstNameHeader
+        '
+        Me.FirstNameHeader.Height = 0!
+        Me.FirstNameHeader.Name = "FirstNameHeader"
+        '
+        'FirstNameFooter
+        '
+        Me.FirstNameFooter.Height = 2.083337E-02!
+        Me.FirstNameFooter.KeepTogether = True
+        Me.FirstNameFooter.Name = "FirstNameFooter"
+        '
+        'Label242
+        '
+        Me.Label242.Height = 0.1666667!
+        Me.Label242.HyperLink = Nothing
+        Me.Label242.Left = 0!
+        Me.Label242.Name = "Label242"
+        Me.Label242.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label242.Tag = ""
+        Me.Label242.Text = "Notes:"
+        Me.Label242.Top = 0.708!
+        Me.Label242.Width = 0.4583333!
+        '
+        'txtMemoOverRMR
+        '
+        Me.txtMemoOverRMR.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemoOverRMR.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemoOverRMR.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemoOverRMR.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemoOverRMR.DataField = "MemoOverRMR"
+        Me.txtMemoOverRMR.Height = 0.1666667!
+        Me.txtMemoOverRMR.Left = 0.458!
+        Me.txtMemoOverRMR.Name = "txtMemoOverRMR"
+        Me.txtMemoOverRMR.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.txtMemoOverRMR.Tag = ""
+        Me.txtMemoOverRMR.Text = "MemoOverRMR"
+        Me.txtMemoOverRMR.Top = 0.708!
+        Me.txtMemoOverRMR.Width = 7.541667!
+        '
+        'txtMemo
+        '
+        Me.txtMemo.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemo.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemo.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemo.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtMemo.DataField = "Memo"
+        Me.txtMemo.Height = 0.1666667!
+        Me.txtMemo.Left = 0.458!
+        Me.txtMemo.Name = "txtMemo"
+        Me.txtMemo.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.txtMemo.Tag = ""
+        Me.txtMemo.Text = "Memo"
+        Me.txtMemo.Top = 0.708!
+        Me.txtMemo.Width = 7.541667!
+        '
+        'GroupIDHeader
+        '
+        Me.GroupIDHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.TextBox1, Me.Label2, Me.TextBox2, Me.Label3, Me.TextBox3, Me.Label4, Me.TextBox4, Me.Line3, Me.Line4, Me.Line5, Me.Line6, Me.Line10})
+        Me.GroupIDHeader.DataField = "GroupID"
+        Me.GroupIDHeader.Height = 0.3333!
+        Me.GroupIDHeader.Name = "GroupIDHeader"
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.1770833!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label1.Tag = ""
+        Me.Label1.Text = "Child's Name:"
+        Me.Label1.Top = 0.104!
+        Me.Label1.Width = 3.5625!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "ChildName"
+        Me.TextBox1.Height = 0.1458333!
+        Me.TextBox1.Left = 0.875!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text-" &
+    "align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.TextBox1.Tag = ""
+        Me.TextBox1.Text = "ChildName"
+        Me.TextBox1.Top = 0.1144167!
+        Me.TextBox1.Width = 2.666667!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1770833!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 3.583333!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label2.Tag = ""
+        Me.Label2.Text = "Child's ID:"
+        Me.Label2.Top = 0.104!
+        Me.Label2.Width = 1.229167!
+        '
+        'TextBox2
+        '
+        Me.TextBox2.DataField = "ChildID"
+        Me.TextBox2.Height = 0.1458333!
+        Me.TextBox2.Left = 4.197917!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text-" &
+    "align: left; ddo-char-set: 1"
+        Me.TextBox2.Tag = ""
+        Me.TextBox2.Text = "ChildID"
+        Me.TextBox2.Top = 0.1144167!
+        Me.TextBox2.Width = 0.6145833!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.1770833!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 4.833333!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label3.Tag = ""
+        Me.Label3.Text = "DOB:"
+        Me.Label3.Top = 0.104!
+        Me.Label3.Width = 1.229167!
+        '
+        'TextBox3
+        '
+        Me.TextBox3.DataField = "BirthDate"
+        Me.TextBox3.Height = 0.1458333!
+        Me.TextBox3.Left = 5.21875!
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.OutputFormat = resources.GetString("TextBox3.OutputFormat")
+        Me.TextBox3.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text-" &
+    "align: left; ddo-char-set: 1"
+        Me.TextBox3.Tag = ""
+        Me.TextBox3.Text = "BirthDate"
+        Me.TextBox3.Top = 0.1144167!
+        Me.TextBox3.Width = 0.8229167!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1770833!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 6.208333!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label4.Tag = ""
+        Me.Label4.Text = "Age:"
+        Me.Label4.Top = 0.104!
+        Me.Label4.Width = 1.229167!
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataField = "ChildAge"
+        Me.TextBox4.Height = 0.1458333!
+        Me.TextBox4.Left = 6.5!
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.OutputFormat = resources.GetString("TextBox4.OutputFormat")
+        Me.TextBox4.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text-" &
+    "align: left; ddo-char-set: 1"
+        Me.TextBox4.Tag = ""
+        Me.TextBox4.Text = "ChildAge"
+        Me.TextBox4.Top = 0.1144167!
+        Me.TextBox4.Width = 0.90625!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0.0!
+        Me.Line3.Left = 0.8854167!
+        Me.Line3.LineWeight = 0.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Tag = ""
+        Me.Line3.Top = 0.2706667!
+        Me.Line3.Width = 2.677083!
+        Me.Line3.X1 = 0.8854167!
+        Me.Line3.X2 = 3.5625!
+        Me.Line3.Y1 = 0.2706667!
+        Me.Line3.Y2 = 0.2706667!
+        '
+        'Line4
+        '
+        Me.Line4.Height = 0.0!
+        Me.Line4.Left = 4.229167!
+        Me.Line4.LineWeight = 0.0!
+        Me.Line4.Name = "Line4"
+        Me.Line4.Tag = ""
+        Me.Line4.Top = 0.2706667!
+        Me.Line4.Width = 0.59375!
+        Me.Line4.X1 = 4.229167!
+        Me.Line4.X2 = 4.822917!
+        Me.Line4.Y1 = 0.2706667!
+        Me.Line4.Y2 = 0.2706667!
+        '
+        'Line5
+        '
+        Me.Line5.Height = 0.0!
+        Me.Line5.Left = 5.21875!
+        Me.Line5.LineWeight = 0.0!
+        Me.Line5.Name = "Line5"
+        Me.Line5.Tag = ""
+        Me.Line5.Top = 0.2706667!
+        Me.Line5.Width = 0.833333!
+        Me.Line5.X1 = 5.21875!
+        Me.Line5.X2 = 6.052083!
+        Me.Line5.Y1 = 0.2706667!
+        Me.Line5.Y2 = 0.2706667!
+        '
+        'Line6
+        '
+        Me.Line6.Height = 0.0!
+        Me.Line6.Left = 6.520833!
+        Me.Line6.LineWeight = 0.0!
+        Me.Line6.Name = "Line6"
+        Me.Line6.Tag = ""
+        Me.Line6.Top = 0.2706667!
+        Me.Line6.Width = 0.916667!
+        Me.Line6.X1 = 6.520833!
+        Me.Line6.X2 = 7.4375!
+        Me.Line6.Y1 = 0.2706667!
+        Me.Line6.Y2 = 0.2706667!
+        '
+        'Line10
+        '
+        Me.Line10.Height = 0.0!
+        Me.Line10.Left = 0!
+        Me.Line10.LineWeight = 1.0!
+        Me.Line10.Name = "Line10"
+        Me.Line10.Tag = ""
+        Me.Line10.Top = 0.0625!
+        Me.Line10.Width = 8.0!
+        Me.Line10.X1 = 0!
+        Me.Line10.X2 = 8.0!
+        Me.Line10.Y1 = 0.0625!
+        Me.Line10.Y2 = 0.0625!
+        '
+        'GroupIDFooter
+        '
+        Me.GroupIDFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label5, Me.txtRegistrationMaterials, Me.lblPaidByAgency, Me.lblPaidByParent, Me.Label8, Me.Label9, Me.Label10, Me.Line7, Me.Line8, Me.Label11, Me.TextBox6, Me.Line9, Me.chkPaidByAgency, Me.chkPaidByParent, Me.CheckBox3, Me.chkAboveRMR, Me.chkNonZeroCoPay, Me.Label229, Me.Label231, Me.chkEnrolled, Me.chkActual, Me.Label136, Me.txtStartDate, Me.txtStopDate, Me.lblStopDate, Me.lnStopDate, Me.Line150, Me.txtMemo, Me.Label242, Me.txtMemoOverRMR})
+        Me.GroupIDFooter.Height = 0.875!
+        Me.GroupIDFooter.Name = "GroupIDFooter"
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.1770833!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 0!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label5.Tag = ""
+        Me.Label5.Text = "Registration/Materials Fee"
+        Me.Label5.Top = 0.219!
+        Me.Label5.Width = 7.4375!
+        '
+        'txtRegistrationMaterials
+        '
+        Me.txtRegistrationMaterials.DataField = "FeeAmount"
+        Me.txtRegistrationMaterials.Height = 0.15625!
+        Me.txtRegistrationMaterials.Left = 1.625!
+        Me.txtRegistrationMaterials.Name = "txtRegistrationMaterials"
+        Me.txtRegistrationMaterials.OutputFormat = resources.GetString("txtRegistrationMaterials.OutputFormat")
+        Me.txtRegistrationMaterials.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtRegistrationMaterials.Tag = ""
+        Me.txtRegistrationMaterials.Text = "FeeAmount"
+        Me.txtRegistrationMaterials.Top = 0.219!
+        Me.txtRegistrationMaterials.Width = 1.09375!
+        '
+        'lblPaidByAgency
+        '
+        Me.lblPaidByAgency.Height = 0.1770833!
+        Me.lblPaidByAgency.HyperLink = Nothing
+        Me.lblPaidByAgency.Left = 4.947917!
+        Me.lblPaidByAgency.Name = "lblPaidByAgency"
+        Me.lblPaidByAgency.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.lblPaidByAgency.Tag = ""
+        Me.lblPaidByAgency.Text = "Paid By Agency"
+        Me.lblPaidByAgency.Top = 0.219!
+        Me.lblPaidByAgency.Width = 1.010417!
+        '
+        'lblPaidByParent
+        '
+        Me.lblPaidByParent.Height = 0.1770833!
+        Me.lblPaidByParent.HyperLink = Nothing
+        Me.lblPaidByParent.Left = 6.406001!
+        Me.lblPaidByParent.Name = "lblPaidByParent"
+        Me.lblPaidByParent.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.lblPaidByParent.Tag = ""
+        Me.lblPaidByParent.Text = "Paid By Parent"
+        Me.lblPaidByParent.Top = 0.21925!
+        Me.lblPaidByParent.Width = 0.96875!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1770833!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 0!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "Sibling Discount"
+        Me.Label8.Top = 0.4583334!
+        Me.Label8.Width = 1.041667!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.15625!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 1.666667!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label9.Tag = ""
+        Me.Label9.Text = "Any sibling discount is included  in the above rates"
+        Me.Label9.Top = 0.4479167!
+        Me.Label9.Width = 2.583333!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.1770833!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 1.364583!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label10.Tag = ""
+        Me.Label10.Text = "Yes"
+        Me.Label10.Top = 0.4583334!
+        Me.Label10.Width = 0.2604167!
+        '
+        'Line7
+        '
+        Me.Line7.Height = 0.0!
+        Me.Line7.Left = 1.666667!
+        Me.Line7.LineWeight = 0.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Tag = ""
+        Me.Line7.Top = 0.6041667!
+        Me.Line7.Width = 2.541666!
+        Me.Line7.X1 = 1.666667!
+        Me.Line7.X2 = 4.208333!
+        Me.Line7.Y1 = 0.6041667!
+        Me.Line7.Y2 = 0.6041667!
+        '
+        'Line8
+        '
+        Me.Line8.Height = 0.0!
+        Me.Line8.Left = 1.625!
+        Me.Line8.LineWeight = 0.0!
+        Me.Line8.Name = "Line8"
+        Me.Line8.Tag = ""
+        Me.Line8.Top = 0.3856667!
+        Me.Line8.Width = 1.104167!
+        Me.Line8.X1 = 1.625!
+        Me.Line8.X2 = 2.729167!
+        Me.Line8.Y1 = 0.3856667!
+        Me.Line8.Y2 = 0.3856667!
+        '
+        'Label11
+        '
+        Me.Label11.Height = 0.1770833!
+        Me.Label11.HyperLink = Nothing
+        Me.Label11.Left = 2.833333!
+        Me.Label11.Name = "Label11"
+        Me.Label11.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label11.Tag = ""
+        Me.Label11.Text = "Fee Date"
+        Me.Label11.Top = 0.219!
+        Me.Label11.Width = 0.625!
+        '
+        'TextBox6
+        '
+        Me.TextBox6.DataField = "FeeDate"
+        Me.TextBox6.Height = 0.15625!
+        Me.TextBox6.Left = 3.53125!
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.OutputFormat = resources.GetString("TextBox6.OutputFormat")
+        Me.TextBox6.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.TextBox6.Tag = ""
+        Me.TextBox6.Text = "FeeDate"
+        Me.TextBox6.Top = 0.219!
+        Me.TextBox6.Width = 1.09375!
+        '
+        'Line9
+        '
+        Me.Line9.Height = 0.0!
+        Me.Line9.Left = 3.458333!
+        Me.Line9.LineWeight = 0.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Tag = ""
+        Me.Line9.Top = 0.3856667!
+        Me.Line9.Width = 1.104167!
+        Me.Line9.X1 = 3.458333!
+        Me.Line9.X2 = 4.5625!
+        Me.Line9.Y1 = 0.3856667!
+        Me.Line9.Y2 = 0.3856667!
+        '
+        'chkPaidByAgency
+        '
+        Me.chkPaidByAgency.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkPaidByAgency.DataField = "PaidByAgency"
+        Me.chkPaidByAgency.Height = 0.167!
+        Me.chkPaidByAgency.Left = 4.666999!
+        Me.chkPaidByAgency.Name = "chkPaidByAgency"
+        Me.chkPaidByAgency.Style = ""
+        Me.chkPaidByAgency.Text = ""
+        Me.chkPaidByAgency.Top = 0.2292501!
+        Me.chkPaidByAgency.Width = 0.2810001!
+        '
+        'chkPaidByParent
+        '
+        Me.chkPaidByParent.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkPaidByParent.DataField = "PaidByParent"
+        Me.chkPaidByParent.Height = 0.167!
+        Me.chkPaidByParent.Left = 6.125!
+        Me.chkPaidByParent.Name = "chkPaidByParent"
+        Me.chkPaidByParent.Style = ""
+        Me.chkPaidByParent.Text = ""
+        Me.chkPaidByParent.Top = 0.2292501!
+        Me.chkPaidByParent.Width = 0.2810001!
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.CheckBox3.DataField = "SiblingDiscount"
+        Me.CheckBox3.Height = 0.177!
+        Me.CheckBox3.Left = 1.083!
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Style = ""
+        Me.CheckBox3.Text = ""
+        Me.CheckBox3.Top = 0.4582501!
+        Me.CheckBox3.Width = 0.2810001!
+        '
+        'chkAboveRMR
+        '
+        Me.chkAboveRMR.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkAboveRMR.DataField = "AboveRMR"
+        Me.chkAboveRMR.Height = 0.167!
+        Me.chkAboveRMR.Left = 6.208!
+        Me.chkAboveRMR.Name = "chkAboveRMR"
+        Me.chkAboveRMR.Style = ""
+        Me.chkAboveRMR.Text = ""
+        Me.chkAboveRMR.Top = 0.688!
+        Me.chkAboveRMR.Visible = False
+        Me.chkAboveRMR.Width = 0.2080001!
+        '
+        'chkNonZeroCoPay
+        '
+        Me.chkNonZeroCoPay.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkNonZeroCoPay.DataField = "NonZeroCoPay"
+        Me.chkNonZeroCoPay.Height = 0.167!
+        Me.chkNonZeroCoPay.Left = 6.708!
+        Me.chkNonZeroCoPay.Name = "chkNonZeroCoPay"
+        Me.chkNonZeroCoPay.Style = ""
+        Me.chkNonZeroCoPay.Text = ""
+        Me.chkNonZeroCoPay.Top = 0.688!
+        Me.chkNonZeroCoPay.Visible = False
+        Me.chkNonZeroCoPay.Width = 0.2080001!
+        '
+        'Label229
+        '
+        Me.Label229.Height = 0.1770833!
+        Me.Label229.HyperLink = Nothing
+        Me.Label229.Left = 6.396!
+        Me.Label229.Name = "Label229"
+        Me.Label229.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label229.Tag = ""
+        Me.Label229.Text = "Pay Actual Attendance Only"
+        Me.Label229.Top = 0.4590001!
+        Me.Label229.Width = 1.604!
+        '
+        'Label231
+        '
+        Me.Label231.Height = 0.1770833!
+        Me.Label231.HyperLink = Nothing
+        Me.Label231.Left = 4.469!
+        Me.Label231.Name = "Label231"
+        Me.Label231.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 1"
+        Me.Label231.Tag = ""
+        Me.Label231.Text = "Pay Enrolled Attendance Only"
+        Me.Label231.Top = 0.4590001!
+        Me.Label231.Width = 1.709!
+        '
+        'chkEnrolled
+        '
+        Me.chkEnrolled.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkEnrolled.DataField = "PayEnrolled"
+        Me.chkEnrolled.Height = 0.177!
+        Me.chkEnrolled.Left = 4.251!
+        Me.chkEnrolled.Name = "chkEnrolled"
+        Me.chkEnrolled.Style = ""
+        Me.chkEnrolled.Text = ""
+        Me.chkEnrolled.Top = 0.4589167!
+        Me.chkEnrolled.Width = 0.2180836!
+        '
+        'chkActual
+        '
+        Me.chkActual.CheckAlignment = System.Drawing.ContentAlignment.MiddleCenter
+        Me.chkActual.DataField = "PayActual"
+        Me.chkActual.Height = 0.177!
+        Me.chkActual.Left = 6.178!
+        Me.chkActual.Name = "chkActual"
+        Me.chkActual.Style = ""
+        Me.chkActual.Text = ""
+        Me.chkActual.Top = 0.4589167!
+        Me.chkActual.Width = 0.218!
+        '
+        'Label136
+        '
+        Me.Label136.Height = 0.1666667!
+        Me.Label136.HyperLink = Nothing
+        Me.Label136.Left = 0!
+        Me.Label136.Name = "Label136"
+        Me.Label136.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label136.Tag = ""
+        Me.Label136.Text = "Effective Date:   Beginning:                                                 " &
+    "                                              "
+        Me.Label136.Top = 0!
+        Me.Label136.Width = 1.583333!
+        '
+        'txtStartDate
+        '
+        Me.txtStartDate.DataField = "StartDate"
+        Me.txtStartDate.Height = 0.1663332!
+        Me.txtStartDate.Left = 1.583333!
+        Me.txtStartDate.Name = "txtStartDate"
+        Me.txtStartDate.OutputFormat = resources.GetString("txtStartDate.OutputFormat")
+        Me.txtStartDate.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtStartDate.Tag = ""
+        Me.txtStartDate.Text = "StartDate"
+        Me.txtStartDate.Top = 0!
+        Me.txtStartDate.Width = 2.71875!
+        '
+        'txtStopDate
+        '
+        Me.txtStopDate.DataField = "StopDate"
+        Me.txtStopDate.Height = 0.1666667!
+        Me.txtStopDate.Left = 4.875!
+        Me.txtStopDate.Name = "txtStopDate"
+        Me.txtStopDate.OutputFormat = resources.GetString("txtStopDate.OutputFormat")
+        Me.txtStopDate.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtStopDate.Tag = ""
+        Me.txtStopDate.Text = "StopDate"
+        Me.txtStopDate.Top = 0!
+        Me.txtStopDate.Width = 2.5625!
+        '
+        'lblStopDate
+        '
+        Me.lblStopDate.Height = 0.1666667!
+        Me.lblStopDate.HyperLink = Nothing
+        Me.lblStopDate.Left = 4.416667!
+        Me.lblStopDate.Name = "lblStopDate"
+        Me.lblStopDate.Style = "color: Black; font-size: 9pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.lblStopDate.Tag = ""
+        Me.lblStopDate.Text = "Ending:                                                             " &
+    "                              "
+        Me.lblStopDate.Top = 0!
+        Me.lblStopDate.Width = 0.4583333!
+        '
+        'lnStopDate
+        '
+        Me.lnStopDate.Height = 0.0!
+        Me.lnStopDate.Left = 4.874667!
+        Me.lnStopDate.LineWeight = 0.0!
+        Me.lnStopDate.Name = "lnStopDate"
+        Me.lnStopDate.Tag = ""
+        Me.lnStopDate.Top = 0.1663332!
+        Me.lnStopDate.Width = 2.541666!
+        Me.lnStopDate.X1 = 4.874667!
+        Me.lnStopDate.X2 = 7.416333!
+        Me.lnStopDate.Y1 = 0.1663332!
+        Me.lnStopDate.Y2 = 0.1663332!
+        '
+        'Line150
+        '
+        Me.Line150.Height = 0.0!
+        Me.Line150.Left = 1.583!
+        Me.Line150.LineWeight = 0.0!
+        Me.Line150.Name = "Line150"
+        Me.Line150.Tag = ""
+        Me.Line150.Top = 0.1663332!
+        Me.Line150.Width = 2.708333!
+        Me.Line150.X1 = 1.583!
+        Me.Line150.X2 = 4.291333!
+        Me.Line150.Y1 = 0.1663332!
+        Me.Line150.Y2 = 0.1663332!
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox5.DataField = "VarHours"
+        Me.TextBox5.Height = 0.167!
+        Me.TextBox5.Left = 1.426!
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.OutputFormat = resources.GetString("TextBox5.OutputFormat")
+        Me.TextBox5.Style = "font-family: Arial; font-size: 6pt; text-align: left; ddo-char-set: 1"
+        Me.TextBox5.Text = "txtRegularHours"
+        Me.TextBox5.Top = 0!
+        Me.TextBox5.Visible = False
+        Me.TextBox5.Width = 1.74!
+        '
+        'CertificateFamilyAllChildrenReport_Default
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportUser\Documents\CAREReports2000.mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptCertificate_Family]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Bottom = 0.25!
+        Me.PageSettings.Margins.Left = 0.25!
+        Me.PageSettings.Margins.Right = 0.25!
+        Me.PageSettings.Margins.Top = 0.25!
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 8.041667!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.SpecialistLastNameSortHeader)
+        Me.Sections.Add(Me.SpecialistFirstNameSortHeader)
+        Me.Sections.Add(Me.ProgramSortHeader)
+        Me.Sections.Add(Me.ParentLastNameSortHeader)
+        Me.Sections.Add(Me.ProviderPayeeNameHeader)
+        Me.Sections.Add(Me.ProviderIDHeader)
+        Me.Sections.Add(Me.LastNameHeader)
+        Me.Sections.Add(Me.FirstNameHeader)
+        Me.Sections.Add(Me.GroupIDHeader)
+        Me.Sections.Add(Me.ScheduleTypeHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.ScheduleTypeFooter)
+        Me.Sections.Add(Me.GroupIDFooter)
+        Me.Sections.Add(Me.FirstNameFooter)
+        Me.Sections.Add(Me.LastNameFooter)
+        Me.Sections.Add(Me.ProviderIDFooter)
+        Me.Sections.Add(Me.ProviderPayeeNameFooter)
+        Me.Sections.Add(Me.ParentLastNameSortFooter)
+        Me.Sections.Add(Me.ProgramSortFooter)
+        Me.Sections.Add(Me.SpecialistFirstNameSortFooter)
+        Me.Sections.Add(Me.SpecialistLastNameSortFooter)
+        Me.Sections.Add(Me.PageFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font" &
+            "-size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.txtNoDetail, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkRateBook, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkDinner, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkSeverelyHandicapped, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkEvening, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkSaturday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkVariable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRateType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStartTime, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStopTime, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDailyHours, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtWeeklyHours, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFTRate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPTRate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFTCoPay, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPTCoPay, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProgramCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtScheduleDetailID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkSunday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkMonday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkTuesday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkWednesday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkThursday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkFriday, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkWeekend, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkSpecialNeeds, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkExceptionalNeeds, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkBreakfast, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkLunch, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkSnack, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtvarHours, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label446, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtScheduleType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label325, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label327, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label305, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label303, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label326, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label352, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label353, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label354, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label328, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label330, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label331, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label333, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label335, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label341, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label342, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label343, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label344, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label345, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label346, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label371, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label373, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label375, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label377, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label379, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label381, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label383, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label385, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label387, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label389, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label337, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label329, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label429, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtTotalHours, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblRateTypeCodes, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyCSZ, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyPhoneExtension, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtParentName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label134, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblCertificateRedeemable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblCertificateNontransferrable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblCertificate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFullTimeFee, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPartTimeFee, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label452, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label449, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label451, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblAgreement, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblAgreementRedeemable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblAgreementNontransferrable, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.FeeRateType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LogoImage, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderPayeeName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label175, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label178, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label216, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderType, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderTypeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderPayeeNameLabel, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label242, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMemoOverRMR, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtMemo, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtRegistrationMaterials, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblPaidByAgency, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblPaidByParent, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkPaidByAgency, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkPaidByParent, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkAboveRMR, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkNonZeroCoPay, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label229, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label231, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkEnrolled, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.chkActual, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label136, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStartDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStopDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblStopDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+End Class

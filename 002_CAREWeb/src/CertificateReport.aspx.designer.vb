@@ -1,0 +1,6 @@
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class CertificateReport_Default
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents ImgLogo As GrapeCity.ActiveReports.SectionReportModel.Picture
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class CertificateReport_GARNEVIA
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,15 @@
+Partial Class CertificateReport_IxroTo
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        MyBase.New()
+        Me.InitializeComponent()
+    End Sub
+    'ActiveReport overrides dispose to clean up the component list. All Controls are disposed here.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+End Class

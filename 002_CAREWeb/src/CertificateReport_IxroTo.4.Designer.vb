@@ -1,0 +1,80 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class CertificateReport_IxroTo
+	Inherits SectionReport
+	Private WithEvents Label378 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label379 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label382 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label383 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label384 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label385 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label386 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label387 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label388 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label406 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label410 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtChildName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label128 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtChildID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label130 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtChildDOB As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label132 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtAge As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Line143 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line144 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line145 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line146 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Label337 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtProgramCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Line373 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents CheckBox1 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox8 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox16 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox9 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents txtRegularRateType As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtRegularWeeklyHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtRegularFullTimeRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtRegularPartTimeRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Line319 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtRegularScheduleDetailID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label326 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label327 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtVacationRateType As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtVacationWeeklyHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtVacationFullTimeRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtVacationPartTimeRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label404 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label405 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line456 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtVacationScheduleDetailID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents CheckBox2 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox3 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox4 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox5 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox6 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox7 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox10 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox11 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox12 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox13 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox14 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents CheckBox15 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+	Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtParentName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtAddress1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label134 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtStartDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtStopDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label152 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line149 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line150 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents lnStopDate As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Label357 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line358 As GrapeCity.ActiveReports.SectionReportModel.Line
+End Class

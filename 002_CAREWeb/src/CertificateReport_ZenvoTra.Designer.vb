@@ -1,0 +1,8 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class CertificateReport_ZenvoTra
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Friend WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Friend WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class ChildAdultCareFoodProgramReport
+
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ChildAdultCareFoodProgramReport_Fixed
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

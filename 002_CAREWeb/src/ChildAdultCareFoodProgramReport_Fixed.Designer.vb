@@ -1,0 +1,140 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ChildAdultCareFoodProgramReport_Fixed
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Friend WithEvents Box134 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box39 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label40 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box41 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box43 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label44 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box45 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label46 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box47 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box50 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box51 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box52 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box53 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents txtNumberFreeMeals As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtNumberReducedMeals As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtNumberBaseMeals As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtTotalNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Box59 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box61 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box62 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label63 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box64 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box65 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box66 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box67 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box68 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box74 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box77 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label78 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label79 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label80 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label81 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box82 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box88 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box95 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box96 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box97 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents txtBreakFastFree As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtLunchFree As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupperFree As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupplementsFree As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtBreakFastReduced As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtLunchReduced As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupperReduced As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupplementsReduced As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtBreakFastBase As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtLunchBase As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupperBase As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupplementsBase As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtBreakFastTotal As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtLunchTotal As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupperTotal As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSupplementsTotal As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Box116 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box117 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label118 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box119 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box120 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box121 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box122 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box123 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box124 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box125 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label128 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label129 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label130 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label131 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label132 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label133 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Text135 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Box139 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Text136 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Box140 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Text137 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box160 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents txtTotalMeals As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label0 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label138 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label154 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box4 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Line20 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Box21 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box23 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box24 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box27 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box37 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label36 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Box141 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box142 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label144 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label145 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label150 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label152 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label153 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line155 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents txtMonth As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtYear As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ChildCareServiceAgreementReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

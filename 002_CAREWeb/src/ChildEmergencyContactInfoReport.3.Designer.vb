@@ -1,0 +1,4 @@
+Partial Public Class ChildEmergencyContactInfoReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

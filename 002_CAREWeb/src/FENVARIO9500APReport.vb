@@ -1,0 +1,112 @@
+Imports GrapeCity.ActiveReports
+Partial Public Class FENVARIO9500APReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label170 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label171 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label172 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label173 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label174 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label175 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label176 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label177 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label178 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label185 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtComments As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutReportMonth As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth11 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtStage2ChildrenTimeOutMonth12 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Box186 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label187 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label188 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label189 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label190 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label191 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label192 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label194 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label195 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label196 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private Property txtStage2ServicesStatePrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2ServicesFederalPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2TransferFromStage1Prior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2NonTransferFromStage1Prior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentChildrenPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2ServicesStateCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2ServicesFederalCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2TransferFromStage1Current As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2NonTransferFromStage1Current As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentChildrenCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2ServicesStateCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2ServicesFederalCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2TransferFromStage1Cumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2NonTransferFromStage1Cumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage2PaymentChildrenCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesStatePrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesFederalPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentChildrenPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesStateCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesFederalCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentChildrenCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesStateCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3ServicesFederalCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private Property txtStage3PaymentChildrenCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    ''' <summary>
+    ''' FetchData writes to ReportMonthEnding, so the field has to be added here, before the first
+    ''' record is fetched.
+    ''' </summary>
+    Private Sub FENVARIO9500APReport_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
+        Fields.Add("ReportMonthEnding")
+    End Sub
+    ''' <summary>
+    ''' This runs once for each fetched record. Each cumulative total is built only from that
+    ''' record's prior and current values, so nothing carries over from an earlier record.
+    ''' </summary>
+    Private Sub FENVARIO9500APReport_FetchData(sender As Object, eArgs As FetchEventArgs) Handles Me.FetchData
+
+        ' The month and the day must both be non-empty. If either is missing, ReportMonthEnding is
+        ' not assigned for this record, so a partial date such as "6/" is never produced.
+        If Utilities.DefaultIfEmpty(Fields("ReportMonth").Value, "").ToString() <> "" And Utilities.DefaultIfEmpty(Fields("ReportDay").Value, "").ToString() <> "" Then
+            ' The result holds a month and day with no year, so month 6 and day 30 give "6/30".
+            Fields("ReportMonthEnding").Value = Fields("ReportMonth").Value & "/" & Fields("ReportDay").Value
+        End If
+
+        ' Value is typed Object, so this addition is late-bound and its result depends on the
+        ' runtime types of the two values. A numeric prior of 1200 and a current of 300 show a
+        ' cumulative of 1500.
+        txtStage2ServicesStateCumulative.Value = txtStage2ServicesStatePrior.Value + txtStage2ServicesStateCurrent.Value
+        txtStage2ServicesFederalCumulative.Value = txtStage2ServicesFederalPrior.Value + txtStage2ServicesFederalCurrent.Value
+        txtStage2TransferFromStage1Cumulative.Value = txtStage2TransferFromStage1Prior.Value + txtStage2TransferFromStage1Current.Value
+        txtStage2NonTransferFromStage1Cumulative.Value = txtStage2NonTransferFromStage1Prior.Value + txtStage2NonTransferFromStage1Current.Value
+        ' Child counts are added the same way as the payment amounts, so 40 prior and 5 current
+        ' give 45.
+        txtStage2PaymentChildrenCumulative.Value = txtStage2PaymentChildrenPrior.Value + txtStage2PaymentChildrenCurrent.Value
+        txtStage2PaymentCumulative.Value = txtStage2PaymentPrior.Value + txtStage2PaymentCurrent.Value
+        ' Stage 3 has no transfer-from-Stage-1 columns, so it gets four cumulative totals while
+        ' Stage 2 gets six.
+        txtStage3ServicesStateCumulative.Value = txtStage3ServicesStatePrior.Value + txtStage3ServicesStateCurrent.Value
+        txtStage3ServicesFederalCumulative.Value = txtStage3ServicesFederalPrior.Value + txtStage3ServicesFederalCurrent.Value
+        txtStage3PaymentCumulative.Value = txtStage3PaymentPrior.Value + txtStage3PaymentCurrent.Value
+        txtStage3PaymentChildrenCumulative.Value = txtStage3PaymentChildrenPrior.Value + txtStage3PaymentChildrenCurrent.Value
+
+    End Sub
+
+
+End Class

@@ -1,0 +1,714 @@
+Partial Public Class FENVARIO9500DORTANORReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer. 
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart6()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FENVARIO9500DORTANORReport))
+        Me.TextBox40.Width = CType(1.329667!, Single)
+        Me.TextBox41.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox41.DataField = "SectionIVDepreciationOrUseAllowancePrior"
+        Me.TextBox41.Height = CType(0.1769998!, Single)
+        Me.TextBox41.Left = CType(3.584!, Single)
+        Me.TextBox41.Name = "TextBox41"
+        Me.TextBox41.OutputFormat = resources.GetString("TextBox41.OutputFormat")
+        Me.TextBox41.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox41.Tag = ""
+        Me.TextBox41.Text = "SectionIVDepreciationOrUseAllowancePrior"
+        Me.TextBox41.Top = CType(2.85!, Single)
+        Me.TextBox41.Width = CType(1.329667!, Single)
+        Me.TextBox42.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox42.DataField = "SectionIVStartUpExpensesPrior"
+        Me.TextBox42.Height = CType(0.188!, Single)
+        Me.TextBox42.Left = CType(3.584!, Single)
+        Me.TextBox42.Name = "TextBox42"
+        Me.TextBox42.OutputFormat = resources.GetString("TextBox42.OutputFormat")
+        Me.TextBox42.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox42.Tag = ""
+        Me.TextBox42.Text = "SectionIVStartUpExpensesPrior"
+        Me.TextBox42.Top = CType(3.1!, Single)
+        Me.TextBox42.Width = CType(1.329667!, Single)
+        Me.TextBox43.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox43.DataField = "SectionIVIndirectCostsPrior"
+        Me.TextBox43.Height = CType(0.1769998!, Single)
+        Me.TextBox43.Left = CType(3.584!, Single)
+        Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.OutputFormat = resources.GetString("TextBox43.OutputFormat")
+        Me.TextBox43.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox43.Tag = ""
+        Me.TextBox43.Text = "SectionIVIndirectCostsPrior"
+        Me.TextBox43.Top = CType(3.621!, Single)
+        Me.TextBox43.Width = CType(1.329667!, Single)
+        Me.TextBox51.DataField = "SectionIVTotalReimbursableExpensesCurrent"
+        Me.TextBox51.Height = CType(0.1666667!, Single)
+        Me.TextBox51.Left = CType(5.03!, Single)
+        Me.TextBox51.Name = "TextBox51"
+        Me.TextBox51.OutputFormat = resources.GetString("TextBox51.OutputFormat")
+        Me.TextBox51.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox51.Tag = ""
+        Me.TextBox51.Text = resources.GetString("TextBox51.Text")
+        Me.TextBox51.Top = CType(4.12!, Single)
+        Me.TextBox51.Width = CType(1.161332!, Single)
+        Me.TextBox52.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox52.DataField = "SectionIVCertificatedSalariesCurrent"
+        Me.TextBox52.Height = CType(0.167!, Single)
+        Me.TextBox52.Left = CType(5.03!, Single)
+        Me.TextBox52.Name = "TextBox52"
+        Me.TextBox52.OutputFormat = resources.GetString("TextBox52.OutputFormat")
+        Me.TextBox52.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox52.Tag = ""
+        Me.TextBox52.Text = "SectionIVCertificatedSalariesCurrent"
+        Me.TextBox52.Top = CType(0.891!, Single)
+        Me.TextBox52.Width = CType(1.229667!, Single)
+        Me.TextBox53.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox53.DataField = "SectionIVClassifiedSalariesCurrent"
+        Me.TextBox53.Height = CType(0.166!, Single)
+        Me.TextBox53.Left = CType(5.03!, Single)
+        Me.TextBox53.Name = "TextBox53"
+        Me.TextBox53.OutputFormat = resources.GetString("TextBox53.OutputFormat")
+        Me.TextBox53.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox53.Tag = ""
+        Me.TextBox53.Text = "SectionIVClassifiedSalariesCurrent"
+        Me.TextBox53.Top = CType(1.1!, Single)
+        Me.TextBox53.Width = CType(1.229667!, Single)
+        Me.TextBox54.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox54.DataField = "SectionIVEmployeeBenefitsCurrent"
+        Me.TextBox54.Height = CType(0.1669998!, Single)
+        Me.TextBox54.Left = CType(5.03!, Single)
+        Me.TextBox54.Name = "TextBox54"
+        Me.TextBox54.OutputFormat = resources.GetString("TextBox54.OutputFormat")
+        Me.TextBox54.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox54.Tag = ""
+        Me.TextBox54.Text = "SectionIVEmployeeBenefitsCurrent"
+        Me.TextBox54.Top = CType(1.392!, Single)
+        Me.TextBox54.Width = CType(1.229667!, Single)
+        Me.TextBox55.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox55.DataField = "SectionIVBooksAndSuppliesCurrent"
+        Me.TextBox55.Height = CType(0.1979998!, Single)
+        Me.TextBox55.Left = CType(5.03!, Single)
+        Me.TextBox55.Name = "TextBox55"
+        Me.TextBox55.OutputFormat = resources.GetString("TextBox55.OutputFormat")
+        Me.TextBox55.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox55.Tag = ""
+        Me.TextBox55.Text = "SectionIVBooksAndSuppliesCurrent"
+        Me.TextBox55.Top = CType(1.602!, Single)
+        Me.TextBox55.Width = CType(1.229667!, Single)
+        Me.TextBox56.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox56.DataField = "SectionIVServicesAndOtherOperatingExpensesCurrent"
+        Me.TextBox56.Height = CType(0.125!, Single)
+        Me.TextBox56.Left = CType(5.03!, Single)
+        Me.TextBox56.Name = "TextBox56"
+        Me.TextBox56.OutputFormat = resources.GetString("TextBox56.OutputFormat")
+        Me.TextBox56.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox56.Tag = ""
+        Me.TextBox56.Text = "SectionIVServicesAndOtherOperatingExpensesCurrent"
+        Me.TextBox56.Top = CType(1.871!, Single)
+        Me.TextBox56.Width = CType(1.229667!, Single)
+        Me.TextBox57.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox57.DataField = "SectionIVOtherApprovedCapitalOutlayCurrent"
+        Me.TextBox57.Height = CType(0.125!, Single)
+        Me.TextBox57.Left = CType(5.03!, Single)
+        Me.TextBox57.Name = "TextBox57"
+        Me.TextBox57.OutputFormat = resources.GetString("TextBox57.OutputFormat")
+        Me.TextBox57.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox57.Tag = ""
+        Me.TextBox57.Text = "SectionIVOtherApprovedCapitalOutlayCurrent"
+        Me.TextBox57.Top = CType(2.112!, Single)
+        Me.TextBox57.Width = CType(1.229667!, Single)
+        Me.TextBox58.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox58.DataField = "SectionIVNewEquipmentCurrent"
+        Me.TextBox58.Height = CType(0.1879998!, Single)
+        Me.TextBox58.Left = CType(5.03!, Single)
+        Me.TextBox58.Name = "TextBox58"
+        Me.TextBox58.OutputFormat = resources.GetString("TextBox58.OutputFormat")
+        Me.TextBox58.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox58.Tag = ""
+        Me.TextBox58.Text = "SectionIVNewEquipmentCurrent"
+        Me.TextBox58.Top = CType(2.36!, Single)
+        Me.TextBox58.Width = CType(1.229667!, Single)
+        Me.TextBox59.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox59.DataField = "SectionIVEquipmentReplacementCurrent"
+        Me.TextBox59.Height = CType(0.1769998!, Single)
+        Me.TextBox59.Left = CType(5.03!, Single)
+        Me.TextBox59.Name = "TextBox59"
+        Me.TextBox59.OutputFormat = resources.GetString("TextBox59.OutputFormat")
+        Me.TextBox59.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox59.Tag = ""
+        Me.TextBox59.Text = "SectionIVEquipmentReplacementCurrent"
+        Me.TextBox59.Top = CType(2.632!, Single)
+        Me.TextBox59.Width = CType(1.229667!, Single)
+        Me.TextBox60.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox60.DataField = "SectionIVDepreciationOrUseAllowanceCurrent"
+        Me.TextBox60.Height = CType(0.1769998!, Single)
+        Me.TextBox60.Left = CType(5.03!, Single)
+        Me.TextBox60.Name = "TextBox60"
+        Me.TextBox60.OutputFormat = resources.GetString("TextBox60.OutputFormat")
+        Me.TextBox60.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox60.Tag = ""
+        Me.TextBox60.Text = "SectionIVDepreciationOrUseAllowanceCurrent"
+        Me.TextBox60.Top = CType(2.85!, Single)
+        Me.TextBox60.Width = CType(1.229667!, Single)
+        Me.TextBox61.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox61.DataField = "SectionIVStartUpExpensesCurrent"
+        Me.TextBox61.Height = CType(0.188!, Single)
+        Me.TextBox61.Left = CType(5.03!, Single)
+        Me.TextBox61.Name = "TextBox61"
+        Me.TextBox61.OutputFormat = resources.GetString("TextBox61.OutputFormat")
+        Me.TextBox61.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox61.Tag = ""
+        Me.TextBox61.Text = "SectionIVStartUpExpensesCurrent"
+        Me.TextBox61.Top = CType(3.1!, Single)
+        Me.TextBox61.Width = CType(1.229667!, Single)
+        Me.TextBox62.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox62.DataField = "SectionIVIndirectCostsCurrent"
+        Me.TextBox62.Height = CType(0.1769998!, Single)
+        Me.TextBox62.Left = CType(5.03!, Single)
+        Me.TextBox62.Name = "TextBox62"
+        Me.TextBox62.OutputFormat = resources.GetString("TextBox62.OutputFormat")
+        Me.TextBox62.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox62.Tag = ""
+        Me.TextBox62.Text = "SectionIVIndirectCostsCurrent"
+        Me.TextBox62.Top = CType(3.621!, Single)
+        Me.TextBox62.Width = CType(1.229667!, Single)
+        Me.TextBox70.DataField = "SectionIVTotalReimbursableExpensesTotal"
+        Me.TextBox70.Height = CType(0.1666667!, Single)
+        Me.TextBox70.Left = CType(6.418!, Single)
+        Me.TextBox70.Name = "TextBox70"
+        Me.TextBox70.OutputFormat = resources.GetString("TextBox70.OutputFormat")
+        Me.TextBox70.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox70.Tag = ""
+        Me.TextBox70.Text = "=[txtSectionIVTotalReimbursableExpensesPrior]+[txtSectionIVTotalReimbursableExpen" &
+    "sesCurrent]"
+        Me.TextBox70.Top = CType(4.12!, Single)
+        Me.TextBox70.Width = CType(1.195!, Single)
+        Me.TextBox71.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox71.DataField = "SectionIVCertificatedSalariesTotal"
+        Me.TextBox71.Height = CType(0.167!, Single)
+        Me.TextBox71.Left = CType(6.418!, Single)
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.OutputFormat = resources.GetString("TextBox71.OutputFormat")
+        Me.TextBox71.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox71.Tag = ""
+        Me.TextBox71.Text = "=[txtSectionIVCertificatedSalariesPrior]+[txtSectionIVCertificatedSalariesCurrent" &
+    "]"
+        Me.TextBox71.Top = CType(0.891!, Single)
+        Me.TextBox71.Width = CType(1.125!, Single)
+        Me.TextBox72.DataField = "SectionIVClassifiedSalariesTotal"
+        Me.TextBox72.Height = CType(0.1659999!, Single)
+        Me.TextBox72.Left = CType(6.418!, Single)
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.OutputFormat = resources.GetString("TextBox72.OutputFormat")
+        Me.TextBox72.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox72.Tag = ""
+        Me.TextBox72.Text = "=[txtSectionIVClassifiedSalariesPrior]+[txtSectionIVClassifiedSalariesCurrent]"
+        Me.TextBox72.Top = CType(1.1!, Single)
+        Me.TextBox72.Width = CType(1.125!, Single)
+        Me.TextBox73.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox73.DataField = "SectionIVEmployeeBenefitsTotal"
+        Me.TextBox73.Height = CType(0.2079998!, Single)
+        Me.TextBox73.Left = CType(6.418!, Single)
+        Me.TextBox73.Name = "TextBox73"
+        Me.TextBox73.OutputFormat = resources.GetString("TextBox73.OutputFormat")
+        Me.TextBox73.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox73.Tag = ""
+        Me.TextBox73.Text = "=[txtSectionIVEmployeeBenefitsPrior]+[txtSectionIVEmployeeBenefitsCurrent]"
+        Me.TextBox73.Top = CType(1.392!, Single)
+        Me.TextBox73.Width = CType(1.125!, Single)
+        Me.TextBox74.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox74.DataField = "SectionIVBooksAndSuppliesTotal"
+        Me.TextBox74.Height = CType(0.1569999!, Single)
+        Me.TextBox74.Left = CType(6.418!, Single)
+        Me.TextBox74.Name = "TextBox74"
+        Me.TextBox74.OutputFormat = resources.GetString("TextBox74.OutputFormat")
+        Me.TextBox74.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox74.Tag = ""
+        Me.TextBox74.Text = "=[txtSectionIVBooksAndSuppliesPrior]+[txtSectionIVBooksAndSuppliesCurrent]"
+        Me.TextBox74.Top = CType(1.602!, Single)
+        Me.TextBox74.Width = CType(1.125!, Single)
+        Me.TextBox75.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox75.DataField = "SectionIVServicesAndOtherOperatingExpensesTotal"
+        Me.TextBox75.Height = CType(0.1660001!, Single)
+        Me.TextBox75.Left = CType(6.418!, Single)
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.OutputFormat = resources.GetString("TextBox75.OutputFormat")
+        Me.TextBox75.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox75.Tag = ""
+        Me.TextBox75.Text = "=[txtSectionIVServicesAndOtherOperatingExpensesPrior]+[txtSectionIVServicesAndOth" &
+    "erOperatingExpensesCurrent]"
+        Me.TextBox75.Top = CType(1.871!, Single)
+        Me.TextBox75.Width = CType(1.125!, Single)
+        Me.TextBox76.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox76.DataField = "SectionIVOtherApprovedCapitalOutlayTotal"
+        Me.TextBox76.Height = CType(0.1660001!, Single)
+        Me.TextBox76.Left = CType(6.418!, Single)
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.OutputFormat = resources.GetString("TextBox76.OutputFormat")
+        Me.TextBox76.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox76.Tag = ""
+        Me.TextBox76.Text = "=[txtSectionIVOtherApprovedCapitalOutlayPrior]+[txtSectionIVOtherApprovedCapitalO" &
+    "utlayCurrent]"
+        Me.TextBox76.Top = CType(2.112!, Single)
+        Me.TextBox76.Width = CType(1.125!, Single)
+        Me.TextBox77.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox77.DataField = "SectionIVNewEquipmentTotal"
+        Me.TextBox77.Height = CType(0.1879998!, Single)
+        Me.TextBox77.Left = CType(6.418!, Single)
+        Me.TextBox77.Name = "TextBox77"
+        Me.TextBox77.OutputFormat = resources.GetString("TextBox77.OutputFormat")
+        Me.TextBox77.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox77.Tag = ""
+        Me.TextBox77.Text = "=[txtSectionIVNewEquipmentPrior]+[txtSectionIVNewEquipmentCurrent]"
+        Me.TextBox77.Top = CType(2.36!, Single)
+        Me.TextBox77.Width = CType(1.125!, Single)
+        Me.TextBox78.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox78.DataField = "SectionIVEquipmentReplacementTotal"
+        Me.TextBox78.Height = CType(0.1769998!, Single)
+        Me.TextBox78.Left = CType(6.418!, Single)
+        Me.TextBox78.Name = "TextBox78"
+        Me.TextBox78.OutputFormat = resources.GetString("TextBox78.OutputFormat")
+        Me.TextBox78.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox78.Tag = ""
+        Me.TextBox78.Text = "=[txtSectionIVEquipmentReplacementPrior]+[txtSectionIVEquipmentReplacementCurrent" &
+    "]"
+        Me.TextBox78.Top = CType(2.632!, Single)
+        Me.TextBox78.Width = CType(1.125!, Single)
+        Me.TextBox79.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox79.DataField = "SectionIVDepreciationOrUseAllowanceTotal"
+        Me.TextBox79.Height = CType(0.2180001!, Single)
+        Me.TextBox79.Left = CType(6.418!, Single)
+        Me.TextBox79.Name = "TextBox79"
+        Me.TextBox79.OutputFormat = resources.GetString("TextBox79.OutputFormat")
+        Me.TextBox79.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox79.Tag = ""
+        Me.TextBox79.Text = "=[txtSectionIVDepreciationOrUseAllowancePrior]+[txtSectionIVDepreciationOrUseAllo" &
+    "wanceCurrent]"
+        Me.TextBox79.Top = CType(2.85!, Single)
+        Me.TextBox79.Width = CType(1.125!, Single)
+        Me.TextBox80.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox80.DataField = "SectionIVStartUpExpensesTotal"
+        Me.TextBox80.Height = CType(0.188!, Single)
+        Me.TextBox80.Left = CType(6.418!, Single)
+        Me.TextBox80.Name = "TextBox80"
+        Me.TextBox80.OutputFormat = resources.GetString("TextBox80.OutputFormat")
+        Me.TextBox80.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox80.Tag = ""
+        Me.TextBox80.Text = "=[txtSectionIVStartUpExpensesPrior]+[txtSectionIVStartUpExpensesCurrent]"
+        Me.TextBox80.Top = CType(3.1!, Single)
+        Me.TextBox80.Width = CType(1.125!, Single)
+        Me.TextBox81.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox81.DataField = "SectionIVIndirectCostsTotal"
+        Me.TextBox81.Height = CType(0.1770003!, Single)
+        Me.TextBox81.Left = CType(6.418!, Single)
+        Me.TextBox81.Name = "TextBox81"
+        Me.TextBox81.OutputFormat = resources.GetString("TextBox81.OutputFormat")
+        Me.TextBox81.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox81.Tag = ""
+        Me.TextBox81.Text = "=[txtSectionIVIndirectCostsPrior]+[txtSectionIVIndirectCostsCurrent]"
+        Me.TextBox81.Top = CType(3.621!, Single)
+        Me.TextBox81.Width = CType(1.125!, Single)
+        Me.Label123.Height = CType(0.1659999!, Single)
+        Me.Label123.HyperLink = Nothing
+        Me.Label123.Left = CType(0.052!, Single)
+        Me.Label123.Name = "Label123"
+        Me.Label123.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label123.Tag = ""
+        Me.Label123.Text = "Budget Impasse Credit"
+        Me.Label123.Top = CType(3.351!, Single)
+        Me.Label123.Width = CType(1.958333!, Single)
+        Me.TextBox130.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox130.DataField = "SectionIVBudgetImpasseCreditPrior"
+        Me.TextBox130.Height = CType(0.1660001!, Single)
+        Me.TextBox130.Left = CType(3.584!, Single)
+        Me.TextBox130.Name = "TextBox130"
+        Me.TextBox130.OutputFormat = resources.GetString("TextBox130.OutputFormat")
+        Me.TextBox130.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox130.Tag = ""
+        Me.TextBox130.Text = "SectionIVBudgetImpasseCreditPrior"
+        Me.TextBox130.Top = CType(3.351!, Single)
+        Me.TextBox130.Width = CType(1.329667!, Single)
+        Me.TextBox131.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox131.DataField = "SectionIVBudgetImpasseCreditCurrent"
+        Me.TextBox131.Height = CType(0.125!, Single)
+        Me.TextBox131.Left = CType(5.03!, Single)
+        Me.TextBox131.Name = "TextBox131"
+        Me.TextBox131.OutputFormat = resources.GetString("TextBox131.OutputFormat")
+        Me.TextBox131.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox131.Tag = ""
+        Me.TextBox131.Text = "SectionIVBudgetImpasseCreditCurrent"
+        Me.TextBox131.Top = CType(3.351!, Single)
+        Me.TextBox131.Width = CType(1.229667!, Single)
+        Me.TextBox132.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox132.DataField = "SectionIVBudgetImpasseCreditTotal"
+        Me.TextBox132.Height = CType(0.1660001!, Single)
+        Me.TextBox132.Left = CType(6.418!, Single)
+        Me.TextBox132.Name = "TextBox132"
+        Me.TextBox132.OutputFormat = resources.GetString("TextBox132.OutputFormat")
+        Me.TextBox132.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox132.Tag = ""
+        Me.TextBox132.Text = "=[txtSectionIVBudgetImpasseCreditPrior]+[txtSectionIVBudgetImpasseCreditCurrent]"
+        Me.TextBox132.Top = CType(3.351!, Single)
+        Me.TextBox132.Width = CType(1.125!, Single)
+        Me.Label125.Height = CType(0.1659998!, Single)
+        Me.Label125.HyperLink = Nothing
+        Me.Label125.Left = CType(0.04300001!, Single)
+        Me.Label125.Name = "Label125"
+        Me.Label125.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label125.Tag = ""
+        Me.Label125.Text = "Direct Payments to Providers (FCCH only)"
+        Me.Label125.Top = CType(0.632!, Single)
+        Me.Label125.Width = CType(4.208333!, Single)
+        Me.TextBox136.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox136.DataField = "SectionIVDirectPaymentsToProvidersPrior"
+        Me.TextBox136.Height = CType(0.166!, Single)
+        Me.TextBox136.Left = CType(3.584!, Single)
+        Me.TextBox136.Name = "TextBox136"
+        Me.TextBox136.OutputFormat = resources.GetString("TextBox136.OutputFormat")
+        Me.TextBox136.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox136.Tag = ""
+        Me.TextBox136.Text = "SectionIVDirectPaymentsToProvidersPrior"
+        Me.TextBox136.Top = CType(0.632!, Single)
+        Me.TextBox136.Width = CType(1.329667!, Single)
+        Me.TextBox137.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox137.DataField = "SectionIVDirectPaymentsToProvidersCurrent"
+        Me.TextBox137.Height = CType(0.166!, Single)
+        Me.TextBox137.Left = CType(5.03!, Single)
+        Me.TextBox137.Name = "TextBox137"
+        Me.TextBox137.OutputFormat = resources.GetString("TextBox137.OutputFormat")
+        Me.TextBox137.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox137.Tag = ""
+        Me.TextBox137.Text = "SectionIVDirectPaymentsToProvidersCurrent"
+        Me.TextBox137.Top = CType(0.632!, Single)
+        Me.TextBox137.Width = CType(1.229667!, Single)
+        Me.TextBox138.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
+        Me.TextBox138.DataField = "SectionIVDirectPaymentsToProvidersTotal"
+        Me.TextBox138.Height = CType(0.166!, Single)
+        Me.TextBox138.Left = CType(6.418!, Single)
+        Me.TextBox138.Name = "TextBox138"
+        Me.TextBox138.OutputFormat = resources.GetString("TextBox138.OutputFormat")
+        Me.TextBox138.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.TextBox138.Tag = ""
+        Me.TextBox138.Text = "=[txtSectionIVDirectPaymentsToProvidersPrior]+[txtSectionIVDirectPaymentsToProvid" &
+    "ersCurrent]"
+        Me.TextBox138.Top = CType(0.632!, Single)
+        Me.TextBox138.Width = CType(1.125!, Single)
+        Me.Line62.Height = CType(0.0!, Single)
+        Me.Line62.Left = CType(0.022!, Single)
+        Me.Line62.LineWeight = CType(0.0!, Single)
+        Me.Line62.Name = "Line62"
+        Me.Line62.Tag = ""
+        Me.Line62.Top = CType(0.5890002!, Single)
+        Me.Line62.Width = CType(7.568!, Single)
+        Me.Line62.X1 = CType(0.022!, Single)
+        Me.Line62.X2 = CType(7.59!, Single)
+        Me.Line62.Y1 = CType(0.5890002!, Single)
+        Me.Line62.Y2 = CType(0.5890002!, Single)
+        Me.Label132.Height = CType(0.1666667!, Single)
+        Me.Label132.HyperLink = Nothing
+        Me.Label132.Left = CType(0.354!, Single)
+        Me.Label132.Name = "Label132"
+        Me.Label132.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label132.Tag = ""
+        Me.Label132.Text = "No Supplemental Revenue check this box and omit Page 15."
+        Me.Label132.Top = CType(5.777!, Single)
+        Me.Label132.Width = CType(3.437001!, Single)
+        Me.Line26.Height = CType(0.0004160404!, Single)
+        Me.Line26.Left = CType(0.0!, Single)
+        Me.Line26.LineWeight = CType(0.0!, Single)
+        Me.Line26.Name = "Line26"
+        Me.Line26.Tag = ""
+        Me.Line26.Top = CType(2.547584!, Single)
+        Me.Line26.Width = CType(7.59!, Single)
+        Me.Line26.X1 = CType(0.0!, Single)
+        Me.Line26.X2 = CType(7.59!, Single)
+        Me.Line26.Y1 = CType(2.548!, Single)
+        Me.Line26.Y2 = CType(2.547584!, Single)
+        Me.Line63.Height = CType(0.0004163384!, Single)
+        Me.Line63.Left = CType(0.0!, Single)
+        Me.Line63.LineWeight = CType(0.0!, Single)
+        Me.Line63.Name = "Line63"
+        Me.Line63.Tag = ""
+        Me.Line63.Top = CType(0.8285838!, Single)
+        Me.Line63.Width = CType(7.59!, Single)
+        Me.Line63.X1 = CType(0.0!, Single)
+        Me.Line63.X2 = CType(7.59!, Single)
+        Me.Line63.Y1 = CType(0.8290001!, Single)
+        Me.Line63.Y2 = CType(0.8285838!, Single)
+        Me.Line20.Height = CType(0.0004160404!, Single)
+        Me.Line20.Left = CType(0.0!, Single)
+        Me.Line20.LineWeight = CType(0.0!, Single)
+        Me.Line20.Name = "Line20"
+        Me.Line20.Tag = ""
+        Me.Line20.Top = CType(1.058584!, Single)
+        Me.Line20.Width = CType(7.59!, Single)
+        Me.Line20.X1 = CType(0.0!, Single)
+        Me.Line20.X2 = CType(7.59!, Single)
+        Me.Line20.Y1 = CType(1.059!, Single)
+        Me.Line20.Y2 = CType(1.058584!, Single)
+        Me.Line21.Height = CType(0.0004160404!, Single)
+        Me.Line21.Left = CType(0.0!, Single)
+        Me.Line21.LineWeight = CType(0.0!, Single)
+        Me.Line21.Name = "Line21"
+        Me.Line21.Tag = ""
+        Me.Line21.Top = CType(1.328584!, Single)
+        Me.Line21.Width = CType(7.59!, Single)
+        Me.Line21.X1 = CType(0.0!, Single)
+        Me.Line21.X2 = CType(7.59!, Single)
+        Me.Line21.Y1 = CType(1.329!, Single)
+        Me.Line21.Y2 = CType(1.328584!, Single)
+        Me.Line22.Height = CType(0.0004160404!, Single)
+        Me.Line22.Left = CType(0.0!, Single)
+        Me.Line22.LineWeight = CType(0.0!, Single)
+        Me.Line22.Name = "Line22"
+        Me.Line22.Tag = ""
+        Me.Line22.Top = CType(1.558584!, Single)
+        Me.Line22.Width = CType(7.59!, Single)
+        Me.Line22.X1 = CType(0.0!, Single)
+        Me.Line22.X2 = CType(7.59!, Single)
+        Me.Line22.Y1 = CType(1.559!, Single)
+        Me.Line22.Y2 = CType(1.558584!, Single)
+        Me.Line23.Height = CType(0.0004159212!, Single)
+        Me.Line23.Left = CType(0.0!, Single)
+        Me.Line23.LineWeight = CType(0.0!, Single)
+        Me.Line23.Name = "Line23"
+        Me.Line23.Tag = ""
+        Me.Line23.Top = CType(1.799584!, Single)
+        Me.Line23.Width = CType(7.59!, Single)
+        Me.Line23.X1 = CType(0.0!, Single)
+        Me.Line23.X2 = CType(7.59!, Single)
+        Me.Line23.Y1 = CType(1.8!, Single)
+        Me.Line23.Y2 = CType(1.799584!, Single)
+        Me.Line24.Height = CType(0.0004160404!, Single)
+        Me.Line24.Left = CType(0.0!, Single)
+        Me.Line24.LineWeight = CType(0.0!, Single)
+        Me.Line24.Name = "Line24"
+        Me.Line24.Tag = ""
+        Me.Line24.Top = CType(2.059584!, Single)
+        Me.Line24.Width = CType(7.59!, Single)
+        Me.Line24.X1 = CType(0.0!, Single)
+        Me.Line24.X2 = CType(7.59!, Single)
+        Me.Line24.Y1 = CType(2.06!, Single)
+        Me.Line24.Y2 = CType(2.059584!, Single)
+        Me.Line25.Height = CType(0.0004160404!, Single)
+        Me.Line25.Left = CType(0.0!, Single)
+        Me.Line25.LineWeight = CType(0.0!, Single)
+        Me.Line25.Name = "Line25"
+        Me.Line25.Tag = ""
+        Me.Line25.Top = CType(2.308584!, Single)
+        Me.Line25.Width = CType(7.59!, Single)
+        Me.Line25.X1 = CType(0.0!, Single)
+        Me.Line25.X2 = CType(7.59!, Single)
+        Me.Line25.Y1 = CType(2.309!, Single)
+        Me.Line25.Y2 = CType(2.308584!, Single)
+        Me.Line27.Height = CType(0.0004160404!, Single)
+        Me.Line27.Left = CType(0.0!, Single)
+        Me.Line27.LineWeight = CType(0.0!, Single)
+        Me.Line27.Name = "Line27"
+        Me.Line27.Tag = ""
+        Me.Line27.Top = CType(2.808584!, Single)
+        Me.Line27.Width = CType(7.59!, Single)
+        Me.Line27.X1 = CType(0.0!, Single)
+        Me.Line27.X2 = CType(7.59!, Single)
+        Me.Line27.Y1 = CType(2.809!, Single)
+        Me.Line27.Y2 = CType(2.808584!, Single)
+        Me.Line28.Height = CType(0.0004160404!, Single)
+        Me.Line28.Left = CType(0.0!, Single)
+        Me.Line28.LineWeight = CType(0.0!, Single)
+        Me.Line28.Name = "Line28"
+        Me.Line28.Tag = ""
+        Me.Line28.Top = CType(3.058584!, Single)
+        Me.Line28.Width = CType(7.59!, Single)
+        Me.Line28.X1 = CType(0.0!, Single)
+        Me.Line28.X2 = CType(7.59!, Single)
+        Me.Line28.Y1 = CType(3.059!, Single)
+        Me.Line28.Y2 = CType(3.058584!, Single)
+        Me.Line29.Height = CType(0.0004160404!, Single)
+        Me.Line29.Left = CType(0.0!, Single)
+        Me.Line29.LineWeight = CType(0.0!, Single)
+        Me.Line29.Name = "Line29"
+        Me.Line29.Tag = ""
+        Me.Line29.Top = CType(3.287584!, Single)
+        Me.Line29.Width = CType(7.59!, Single)
+        Me.Line29.X1 = CType(0.0!, Single)
+        Me.Line29.X2 = CType(7.59!, Single)
+        Me.Line29.Y1 = CType(3.288!, Single)
+        Me.Line29.Y2 = CType(3.287584!, Single)
+        Me.Line30.Height = CType(0.0!, Single)
+        Me.Line30.Left = CType(0.0!, Single)
+        Me.Line30.LineWeight = CType(0.0!, Single)
+        Me.Line30.Name = "Line30"
+        Me.Line30.Tag = ""
+        Me.Line30.Top = CType(3.548!, Single)
+        Me.Line30.Width = CType(7.59!, Single)
+        Me.Line30.X1 = CType(0.0!, Single)
+        Me.Line30.X2 = CType(7.59!, Single)
+        Me.Line30.Y1 = CType(3.548!, Single)
+        Me.Line30.Y2 = CType(3.548!, Single)
+        Me.Line4.Height = CType(0.0!, Single)
+        Me.Line4.Left = CType(0.0!, Single)
+        Me.Line4.LineWeight = CType(0.0!, Single)
+        Me.Line4.Name = "Line4"
+        Me.Line4.Tag = ""
+        Me.Line4.Top = CType(3.829!, Single)
+        Me.Line4.Width = CType(7.59!, Single)
+        Me.Line4.X1 = CType(0.0!, Single)
+        Me.Line4.X2 = CType(7.59!, Single)
+        Me.Line4.Y1 = CType(3.829!, Single)
+        Me.Line4.Y2 = CType(3.829!, Single)
+        '
+        'CertifiedHeader
+        '
+        Me.CertifiedHeader.CanGrow = False
+        Me.CertifiedHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtChildHeader, Me.txtGroupHeader, Me.txtHeaderTittle, Me.txtSectionIPartII, Me.txtSectionIIPartII, Me.lblDayOfEnroll, Me.Box1066, Me.Shape50, Me.Shape51, Me.Shape52, Me.Shape53, Me.Label301, Me.Label299, Me.Label295, Me.Label300, Me.Label298, Me.txtSectionFlag, Me.txtCert_Header, Me.txtMentalHealthCare_Header, Me.Box277})
+        Me.CertifiedHeader.DataField = "Certified"
+        Me.CertifiedHeader.Height = CType(0.4584167!, Single)
+        Me.CertifiedHeader.KeepTogether = True
+        Me.CertifiedHeader.Name = "CertifiedHeader"
+        Me.CertifiedHeader.RepeatStyle = GrapeCity.ActiveReports.SectionReportModel.RepeatStyle.OnPage
+        '
+        'txtChildHeader
+        '
+        Me.txtChildHeader.DataField = "ChildHeader"
+        Me.txtChildHeader.Height = CType(0.125!, Single)
+        Me.txtChildHeader.Left = CType(1.453!, Single)
+        Me.txtChildHeader.Name = "txtChildHeader"
+        Me.txtChildHeader.Style = "color: Black; font-size: 9pt; font-style: normal; font-weight: bold; text-align: " &
+    "center"
+        Me.txtChildHeader.Tag = ""
+        Me.txtChildHeader.Text = "CHILD HEADER"
+        Me.txtChildHeader.Top = CType(0.269!, Single)
+        Me.txtChildHeader.Visible = False
+        Me.txtChildHeader.Width = CType(0.6839998!, Single)
+        '
+        'txtGroupHeader
+        '
+        Me.txtGroupHeader.Height = CType(0.2291667!, Single)
+        Me.txtGroupHeader.Left = CType(0.1769996!, Single)
+        Me.txtGroupHeader.Name = "txtGroupHeader"
+        Me.txtGroupHeader.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left"
+        Me.txtGroupHeader.Tag = ""
+        Me.txtGroupHeader.Text = Nothing
+        Me.txtGroupHeader.Top = CType(0.156!, Single)
+        Me.txtGroupHeader.Visible = False
+        Me.txtGroupHeader.Width = CType(2.583667!, Single)
+        '
+        'txtHeaderTittle
+        '
+        Me.txtHeaderTittle.Height = CType(0.3940002!, Single)
+        Me.txtHeaderTittle.Left = CType(0.04699954!, Single)
+        Me.txtHeaderTittle.Name = "txtHeaderTittle"
+        Me.txtHeaderTittle.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.txtHeaderTittle.Tag = ""
+        Me.txtHeaderTittle.Text = Nothing
+        Me.txtHeaderTittle.Top = CType(0.053!, Single)
+        Me.txtHeaderTittle.Width = CType(3.005!, Single)
+        '
+        'txtSectionIPartII
+        '
+        Me.txtSectionIPartII.Height = CType(0.2291667!, Single)
+        Me.txtSectionIPartII.Left = CType(0.1359996!, Single)
+        Me.txtSectionIPartII.Name = "txtSectionIPartII"
+        Me.txtSectionIPartII.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: center"
+        Me.txtSectionIPartII.Tag = ""
+        Me.txtSectionIPartII.Text = "Certified Children"
+        Me.txtSectionIPartII.Top = CType(0.197!, Single)
+        Me.txtSectionIPartII.Visible = False
+        Me.txtSectionIPartII.Width = CType(2.583667!, Single)
+        '
+        'txtSectionIIPartII
+        '
+        Me.txtSectionIIPartII.Height = CType(0.219!, Single)
+        Me.txtSectionIIPartII.Left = CType(0.1879996!, Single)
+        Me.txtSectionIIPartII.Name = "txtSectionIIPartII"
+        Me.txtSectionIIPartII.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: center"
+        Me.txtSectionIIPartII.Tag = ""
+        Me.txtSectionIIPartII.Text = "Non-Certified Children"
+        Me.txtSectionIIPartII.Top = CType(0.229!, Single)
+        Me.txtSectionIIPartII.Visible = False
+        Me.txtSectionIIPartII.Width = CType(2.569!, Single)
+        '
+        'lblDayOfEnroll
+        '
+        Me.lblDayOfEnroll.Height = CType(0.197!, Single)
+        Me.lblDayOfEnroll.HyperLink = Nothing
+        Me.lblDayOfEnroll.Left = CType(0.2059996!, Single)
+        Me.lblDayOfEnroll.Name = "lblDayOfEnroll"
+        Me.lblDayOfEnroll.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: center"
+        Me.lblDayOfEnroll.Tag = ""
+        Me.lblDayOfEnroll.Text = "Days of Enrollment"
+        Me.lblDayOfEnroll.Top = CType(0.229!, Single)
+        Me.lblDayOfEnroll.Visible = False
+        Me.lblDayOfEnroll.Width = CType(2.584!, Single)
+        '
+        'Box1066
+        '
+        Me.Box1066.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box1066.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box1066.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box1066.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box1066.Height = CType(0.447!, Single)
+        Me.Box1066.Left = CType(9.243!, Single)
+        Me.Box1066.Name = "Box1066"
+        Me.Box1066.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Box1066.Tag = ""
+        Me.Box1066.Top = CType(0.0!, Single)
+        Me.Box1066.Width = CType(1.391001!, Single)
+        '
+        'Shape50
+        '
+        Me.Shape50.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape50.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape50.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape50.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape50.Height = CType(0.447!, Single)
+        Me.Shape50.Left = CType(7.73!, Single)
+        Me.Shape50.Name = "Shape50"
+        Me.Shape50.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Shape50.Tag = ""
+        Me.Shape50.Top = CType(0.0!, Single)
+        Me.Shape50.Width = CType(1.513!, Single)
+        '
+        'Shape51
+        '
+        Me.Shape51.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape51.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape51.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape51.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape51.Height = CType(0.447!, Single)
+        Me.Shape51.Left = CType(6.209!, Single)
+        Me.Shape51.Name = "Shape51"
+        Me.Shape51.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Shape51.Tag = ""
+        Me.Shape51.Top = CType(0.0!, Single)
+        Me.Shape51.Width = CType(1.521!, Single)
+        '
+        'Shape52
+        '
+        Me.Shape52.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape52.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape52.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape52.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape52.Height = CType(0.447!, Single)
+        Me.Shape52.Left = CType(4.688!, Single)
+        Me.Shape52.Name = "Shape52"
+        Me.Shape52.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Shape52.Tag = ""
+        Me.Shape52.Top = CType(0.0!, Single)
+        Me.Shape52.Width = CType(1.521001!, Single)
+        '
+        'Shape53
+        '
+        Me.Shape53.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape53.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape53.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape53.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Shape53.Height = CType(0.447!, Single)
+        Me.Shape53.Left = CType(3.167!, Single)
+        Me.Shape53.Name = "Shape53"
+        Me.Shape53.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+        Me.Shape53.Tag = ""
+        Me.Shape53.Top = CType(0.0!, Single)
+    End Sub
+
+End Class

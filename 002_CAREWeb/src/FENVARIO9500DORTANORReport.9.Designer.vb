@@ -1,0 +1,79 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class FENVARIO9500DORTANORReport
+    Inherits SectionReport
+
+    Private WithEvents TextBox27 As TextBox
+    Private WithEvents TextBox28 As TextBox
+    Private WithEvents TextBox29 As TextBox
+    Private WithEvents TextBox30 As TextBox
+    Private WithEvents TextBox31 As TextBox
+    Private WithEvents TextBox44 As TextBox
+    Private WithEvents TextBox45 As TextBox
+    Private WithEvents TextBox46 As TextBox
+    Private WithEvents TextBox48 As TextBox
+    Private WithEvents TextBox49 As TextBox
+    Private WithEvents TextBox50 As TextBox
+    Private WithEvents TextBox63 As TextBox
+    Private WithEvents TextBox64 As TextBox
+    Private WithEvents TextBox65 As TextBox
+    Private WithEvents TextBox66 As TextBox
+    Private WithEvents TextBox67 As TextBox
+    Private WithEvents TextBox68 As TextBox
+    Private WithEvents TextBox69 As TextBox
+    Private WithEvents Line65 As Line
+    Private WithEvents TextBox82 As TextBox
+    Private WithEvents Line18 As Line
+    Private WithEvents Line40 As Line
+    Private WithEvents Line64 As Line
+    Private WithEvents Line11 As Line
+    Private WithEvents Line9 As Line
+    Private WithEvents Line10 As Line
+    Private WithEvents Line5 As Line
+    Private WithEvents Line8 As Line
+    Private WithEvents Line6 As Line
+    Private WithEvents Line61 As Line
+    Private WithEvents Shape11 As Shape
+    Private WithEvents txtNonCertifiedTotal_FooterLabel As TextBox
+    Private WithEvents Shape29 As Shape
+    Private WithEvents txtTotal As TextBox
+    Private WithEvents TextBox159 As TextBox
+    Private WithEvents Label80 As Label
+    Private WithEvents Line7 As Line
+    Private WithEvents txtPriorPeriod As TextBox
+    Private WithEvents txtCurrentPeriod As TextBox
+    Private WithEvents txtFiscalYear As TextBox
+    Private WithEvents Line17 As Line
+    Private WithEvents Line19 As Line
+    Private WithEvents Line31 As Line
+    Private WithEvents Line32 As Line
+    Private WithEvents Shape12 As Shape
+    Private WithEvents Shape19 As Shape
+    Private WithEvents Shape28 As Shape
+    Private WithEvents Shape30 As Shape
+    Private WithEvents Shape35 As Shape
+    Private WithEvents Label62 As Label
+    Private WithEvents Label63 As Label
+    Private WithEvents Label67 As Label
+    Private WithEvents Label81 As Label
+    Private WithEvents Label84 As Label
+    Private WithEvents Shape36 As Shape
+    Private WithEvents txtCertifiedTotal_FooterLabel As TextBox
+    Private WithEvents txtTotalDaysOfEnrollmentPrior As TextBox
+    Private WithEvents txtTotalDaysOfEnrollmentCurrent As TextBox
+    Private WithEvents txtTotalDaysOfEnrollmentCumulative As TextBox
+    Private WithEvents txtTotalDaysOfEnrollmentAdjusted As TextBox
+    Private WithEvents Line1131 As Line
+    Private WithEvents Line1133 As Line
+    Private WithEvents Line1134 As Line
+    Private WithEvents Line1135 As Line
+    Private WithEvents Line1136 As Line
+    Private WithEvents Label1137 As Label
+    Private WithEvents Line1 As Line
+    Private WithEvents TextBox2 As TextBox
+    Private WithEvents Line2 As Line
+    Private WithEvents Shape37 As Shape
+    Private WithEvents Shape38 As Shape
+    Private WithEvents Shape41 As Shape
+End Class

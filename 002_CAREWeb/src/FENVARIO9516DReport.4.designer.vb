@@ -1,0 +1,4 @@
+Partial Class FENVARIO9516DReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

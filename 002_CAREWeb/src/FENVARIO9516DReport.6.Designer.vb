@@ -1,0 +1,64 @@
+Partial Public Class FENVARIO9516DReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents CertifiedHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents CertifiedFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents SectionHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents SectionFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Page1Header As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Page1Footer As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents txtGroupHeader As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label1128 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1272 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label303 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label301 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1206 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label298 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label302 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1204 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label300 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label295 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label296 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box1067 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1208 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1066 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1065 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1064 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box277 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box280 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label289 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label290 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label291 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label292 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label293 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1127 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label1205 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line294 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1273 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1274 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1275 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1276 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1277 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1278 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1111 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Text1109 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line1113 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1114 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1115 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1116 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1117 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1118 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1217 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box1051 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label1052 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtPriorPeriodDaysOfAttendance As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCurrentDaysOfAttendance As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Box1196 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1197 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1213 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1266 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Line1166 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1167 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line1168 As GrapeCity.ActiveReports.SectionReportModel.Line
+
+End Class

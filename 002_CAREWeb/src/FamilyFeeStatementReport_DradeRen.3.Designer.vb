@@ -1,0 +1,52 @@
+Partial Public Class FamilyFeeStatementReport_DradeRen
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents PaymentPlanHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents PaymentPlanFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtPaymentPlanText As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPaymentPlanDate_Footer As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents hdrPageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents txtDate As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ftrPageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents FamilyIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label68 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSpecialistName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label37 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label76 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProgram As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyCityStZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyCityStZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPaymentPlanDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPriorCharges As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyFeeContact As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents CheckBox1 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents FamilyIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+End Class

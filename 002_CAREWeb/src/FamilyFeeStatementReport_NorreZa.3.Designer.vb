@@ -1,0 +1,4 @@
+Partial Public Class FamilyFeeStatementReport_NorreZa
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,53 @@
+Partial Public Class FamilyFeeStatementReport_OBTETRA
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents FamilyIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents FamilyIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents PaymentPlanHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents hdrPPlan As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label68 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSpecialistName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label37 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label76 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label75 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label74 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label72 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label73 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label69 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProgram As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyCityStZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyCityStZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPaymentPlanDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line45 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtPriorCharges As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label70 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label71 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyFeeContact As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text109 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Shape1 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents lblTotalAmoutDue As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblMakePayableSpanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFinalTotalDueF As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lblTotalAmountDueSpanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFinalPriorCharges As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFinalTotalDue As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lblAmountDue As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

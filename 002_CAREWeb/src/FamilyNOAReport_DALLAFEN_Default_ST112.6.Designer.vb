@@ -1,0 +1,82 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+
+Partial Public Class FamilyNOAReport_DALLAFEN_Default_ST112
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label25 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line26 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line27 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line28 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line29 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line30 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line31 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line32 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line33 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Text295 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPrimaryParentName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtSpecialist As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Text236 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPrimaryParentAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPrimaryParentCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line298 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label302 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label303 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label327 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line328 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label300 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text335 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader1 As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter1 As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents Box11 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label50 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label304 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label305 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label306 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label307 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label308 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label309 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label310 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label311 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label287 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label288 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label289 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label290 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label291 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label292 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label312 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label313 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label61 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label62 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label63 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label66 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label67 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label68 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

@@ -1,0 +1,83 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_Default_ST114
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+#Region "ActiveReport Designer generated code"
+
+    Private WithEvents Label53 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line4 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label54 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label57 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label64 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents CheckBox18 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox19 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox20 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox21 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox22 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox23 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents Label100 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label101 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label103 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label45 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box11 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label50 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label48 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label304 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label305 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label306 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label307 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label308 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label309 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label310 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label29 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label30 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label32 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label33 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label311 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label287 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label288 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label289 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label290 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label291 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label41 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label292 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label312 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label313 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label49 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label58 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label59 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label60 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label61 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents CheckBox1 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox9 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox10 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+#End Region
+
+End Class

@@ -1,0 +1,2770 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST110
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST110))
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Me.PageHeader1 = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtAgencyCityStateZip = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyPhone = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgency = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtSpecialist = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFamilyID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPrimaryParentName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtNOADate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label22 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label34 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label43 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label51 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line53 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtEffectiveDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label244 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label42 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label247 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label25 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line265 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line266 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line267 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line268 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line269 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line270 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line271 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line272 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Text281 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text282 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text283 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line5 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line7 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line9 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line11 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line13 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line15 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label16 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line17 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line298 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Comments = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PageFooter1 = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.GroupHeader1 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label55 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label48 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label45 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label109 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label50 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Box11 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label19 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label23 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label27 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label29 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label30 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label31 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label32 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label33 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label311 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label35 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label36 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label37 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label38 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label24 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label26 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label41 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label28 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label39 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label313 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label49 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label52 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label59 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label60 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label61 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label62 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label63 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label66 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label67 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label68 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label69 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label72 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label73 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label74 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label75 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label76 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label78 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label79 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label82 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line83 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label85 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label87 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label89 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label91 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line92 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label93 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line94 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line95 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line96 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line97 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line98 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label102 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label104 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label105 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line106 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line107 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label110 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line111 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line112 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line113 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line114 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line115 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line116 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line117 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line118 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line119 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label120 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label121 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label122 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label123 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label124 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label125 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label126 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label127 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label128 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label131 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label132 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line133 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line134 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line135 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line136 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label137 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label138 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label139 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label140 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label141 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line142 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtHearingAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtHearingAddress2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtHearingCityStateZipCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidCityStateZipCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label314 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label40 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label44 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label46 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.CheckBox1 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox2 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox3 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox4 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox5 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox6 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox7 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox8 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox9 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox10 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.GroupHeader2 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.GroupFooter2 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label47 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        CType(Me.txtAgencyCityStateZip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgency, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPrimaryParentName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtNOADate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label244, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label42, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label247, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text281, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text282, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text283, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Comments, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label109, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label311, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label313, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label66, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label73, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label74, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label75, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label76, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label78, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label79, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label82, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label85, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label87, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label89, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label91, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label93, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label102, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label104, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label105, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label110, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label120, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label121, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label123, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label124, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label126, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label127, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label128, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label131, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label132, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label137, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label138, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label139, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label140, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label141, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingAddress2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingCityStateZipCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidCityStateZipCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label314, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader1
+        '
+        Me.PageHeader1.Height = 0.0!
+        Me.PageHeader1.Name = "PageHeader1"
+        '
+        'Detail1
+        '
+        Me.Detail1.BackColor = System.Drawing.Color.White
+        Me.Detail1.CanGrow = False
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtAgencyCityStateZip, Me.txtAgencyPhone, Me.txtAgencyAddress, Me.txtAgency, Me.txtSpecialist, Me.txtFamilyID, Me.txtPrimaryParentName, Me.txtNOADate, Me.Label21, Me.Label22, Me.Label34, Me.Label43, Me.Label51, Me.Line53, Me.txtEffectiveDate, Me.Label244, Me.Label42, Me.Label247, Me.Label25, Me.Line265, Me.Line266, Me.Line267, Me.Line268, Me.Line269, Me.Line270, Me.Line271, Me.Line272, Me.Text281, Me.Text282, Me.Text283, Me.Label2, Me.Line3, Me.Label4, Me.Line5, Me.Label6, Me.Line7, Me.Label8, Me.Line9, Me.Label10, Me.Line11, Me.Label12, Me.Line13, Me.Label14, Me.Line15, Me.Label16, Me.Line17, Me.Line298, Me.Comments})
+        Me.Detail1.Height = 9.534722!
+        Me.Detail1.KeepTogether = True
+        Me.Detail1.Name = "Detail1"
+        '
+        'txtAgencyCityStateZip
+        '
+        Me.txtAgencyCityStateZip.DataField = "AgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Height = 0.1666667!
+        Me.txtAgencyCityStateZip.Left = 5.701301!
+        Me.txtAgencyCityStateZip.Name = "txtAgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyCityStateZip.Tag = ""
+        Me.txtAgencyCityStateZip.Text = "AgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Top = 1.706667!
+        Me.txtAgencyCityStateZip.Width = 2.271667!
+        '
+        'txtAgencyPhone
+        '
+        Me.txtAgencyPhone.DataField = "AgencyPhone"
+        Me.txtAgencyPhone.Height = 0.1666667!
+        Me.txtAgencyPhone.Left = 5.701301!
+        Me.txtAgencyPhone.Name = "txtAgencyPhone"
+        Me.txtAgencyPhone.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyPhone.Tag = ""
+        Me.txtAgencyPhone.Text = "=FormatField([AgencyPhone],""PhoneNumber"")"
+        Me.txtAgencyPhone.Top = 1.29!
+        Me.txtAgencyPhone.Width = 2.271667!
+        '
+        'txtAgencyAddress
+        '
+        Me.txtAgencyAddress.DataField = "AgencyStreetAddress"
+        Me.txtAgencyAddress.Height = 0.1666667!
+        Me.txtAgencyAddress.Left = 5.701301!
+        Me.txtAgencyAddress.Name = "txtAgencyAddress"
+        Me.txtAgencyAddress.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyAddress.Tag = ""
+        Me.txtAgencyAddress.Text = "AgencyStreetAddress"
+        Me.txtAgencyAddress.Top = 1.498333!
+        Me.txtAgencyAddress.Width = 2.271667!
+        '
+        'txtAgency
+        '
+        Me.txtAgency.DataField = "AgencyName"
+        Me.txtAgency.Height = 0.1666667!
+        Me.txtAgency.Left = 5.701301!
+        Me.txtAgency.Name = "txtAgency"
+        Me.txtAgency.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgency.Tag = ""
+        Me.txtAgency.Text = "AgencyName"
+        Me.txtAgency.Top = 1.081667!
+        Me.txtAgency.Width = 2.271667!
+        '
+        'txtSpecialist
+        '
+        Me.txtSpecialist.DataField = "SpecialistName"
+        Me.txtSpecialist.Height = 0.1666667!
+        Me.txtSpecialist.Left = 5.701301!
+        Me.txtSpecialist.Name = "txtSpecialist"
+        Me.txtSpecialist.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtSpecialist.Tag = ""
+        Me.txtSpecialist.Text = "SpecialistName"
+        Me.txtSpecialist.Top = 0.6650004!
+        Me.txtSpecialist.Width = 2.271667!
+        '
+        'txtFamilyID
+        '
+        Me.txtFamilyID.DataField = "CaseNumber"
+        Me.txtFamilyID.Height = 0.1666667!
+        Me.txtFamilyID.Left = 5.701301!
+        Me.txtFamilyID.Name = "txtFamilyID"
+        Me.txtFamilyID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtFamilyID.Tag = ""
+        Me.txtFamilyID.Text = "CaseNumber"
+        Me.txtFamilyID.Top = 0.4566669!
+        Me.txtFamilyID.Width = 2.271667!
+        '
+        'txtPrimaryParentName
+        '
+        Me.txtPrimaryParentName.DataField = "FamilyName"
+        Me.txtPrimaryParentName.Height = 0.1666667!
+        Me.txtPrimaryParentName.Left = 5.701301!
+        Me.txtPrimaryParentName.Name = "txtPrimaryParentName"
+        Me.txtPrimaryParentName.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtPrimaryParentName.Tag = ""
+        Me.txtPrimaryParentName.Text = "FamilyName"
+        Me.txtPrimaryParentName.Top = 0.2483337!
+        Me.txtPrimaryParentName.Width = 2.271667!
+        '
+        'txtNOADate
+        '
+        Me.txtNOADate.DataField = "NOADate"
+        Me.txtNOADate.Height = 0.1666667!
+        Me.txtNOADate.Left = 5.701301!
+        Me.txtNOADate.Name = "txtNOADate"
+        Me.txtNOADate.OutputFormat = resources.GetString("txtNOADate.OutputFormat")
+        Me.txtNOADate.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left; white-space:" &
+            " nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtNOADate.Tag = ""
+        Me.txtNOADate.Text = "NOADate"
+        Me.txtNOADate.Top = 0.04!
+        Me.txtNOADate.Width = 2.271667!
+        '
+        'Label21
+        '
+        Me.Label21.Height = 0.6666667!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 4.2917!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label21.Tag = ""
+        Me.Label21.Text = "¿Tiene Preguntas? Llame al representante de la Agencia que se menciona      arriba." &
+            " Usted también puede llamar si piensa que esta notificación está equivocada o co" &
+            "ntiene algo equivocado."
+        Me.Label21.Top = 2.1667!
+        Me.Label21.Width = 3.447917!
+        '
+        'Label22
+        '
+        Me.Label22.Height = 0.6875!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 4.2917!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label22.Tag = ""
+        Me.Label22.Text = "Audencia con el Estado: Si usted piensa que esta notificación está   equivocada o " &
+            "no es justa, Usted puede pedir una audencia. El reverso de esta página le dirá c" &
+            "ómo. " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label22.Top = 2.9167!
+        Me.Label22.Width = 3.104167!
+        '
+        'Label34
+        '
+        Me.Label34.Height = 0.8541667!
+        Me.Label34.HyperLink = Nothing
+        Me.Label34.Left = 0.04166667!
+        Me.Label34.Name = "Label34"
+        Me.Label34.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label34.Tag = ""
+        Me.Label34.Text = resources.GetString("Label34.Text")
+        Me.Label34.Top = 3.6875!
+        Me.Label34.Width = 3.958333!
+        '
+        'Label43
+        '
+        Me.Label43.Height = 0.6875!
+        Me.Label43.HyperLink = Nothing
+        Me.Label43.Left = 0.1666667!
+        Me.Label43.Name = "Label43"
+        Me.Label43.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label43.Tag = ""
+        Me.Label43.Text = resources.GetString("Label43.Text")
+        Me.Label43.Top = 8.791667!
+        Me.Label43.Width = 3.791667!
+        '
+        'Label51
+        '
+        Me.Label51.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Height = 0.2291667!
+        Me.Label51.HyperLink = Nothing
+        Me.Label51.Left = 0.04652778!
+        Me.Label51.Name = "Label51"
+        Me.Label51.Style = "background-color: Silver; color: Black; font-family: Times New Roman; font-size: " &
+            "12pt; font-weight: bold; text-align: center"
+        Me.Label51.Tag = ""
+        Me.Label51.Text = "DECISION SOBRE CUIDADO INFANTIL"
+        Me.Label51.Top = 3.416667!
+        Me.Label51.Width = 3.958333!
+        '
+        'Line53
+        '
+        Me.Line53.Height = 6.083333!
+        Me.Line53.Left = 4.083333!
+        Me.Line53.LineWeight = 5.0!
+        Me.Line53.Name = "Line53"
+        Me.Line53.Tag = ""
+        Me.Line53.Top = 3.416667!
+        Me.Line53.Width = 0!
+        Me.Line53.X1 = 4.083333!
+        Me.Line53.X2 = 4.083333!
+        Me.Line53.Y1 = 3.416667!
+        Me.Line53.Y2 = 9.5!
+        '
+        'txtEffectiveDate
+        '
+        Me.txtEffectiveDate.DataField = "EffectiveDateDisplay"
+        Me.txtEffectiveDate.Height = 0.1458333!
+        Me.txtEffectiveDate.Left = 0.3333333!
+        Me.txtEffectiveDate.Name = "txtEffectiveDate"
+        Me.txtEffectiveDate.OutputFormat = resources.GetString("txtEffectiveDate.OutputFormat")
+        Me.txtEffectiveDate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+            "-align: center; text-decoration: underline"
+        Me.txtEffectiveDate.Tag = ""
+        Me.txtEffectiveDate.Text = "EffectiveDateDisplay"
+        Me.txtEffectiveDate.Top = 3.708333!
+        Me.txtEffectiveDate.Width = 0.7083333!
+        '
+        'Label244
+        '
+        Me.Label244.Height = 0.2083333!
+        Me.Label244.HyperLink = Nothing
+        Me.Label244.Left = 0.04166667!
+        Me.Label244.Name = "Label244"
+        Me.Label244.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label244.Tag = ""
+        Me.Label244.Text = "Se ha determinado lo siguiente:"
+        Me.Label244.Top = 5.239583!
+        Me.Label244.Width = 3.916667!
+        '
+        'Label42
+        '
+        Me.Label42.Height = 2.583333!
+        Me.Label42.HyperLink = Nothing
+        Me.Label42.Left = 0.2013889!
+        Me.Label42.Name = "Label42"
+        Me.Label42.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+            "text-align: left; ddo-char-set: 1"
+        Me.Label42.Tag = ""
+        Me.Label42.Text = resources.GetString("Label42.Text")
+        Me.Label42.Top = 5.5!
+        Me.Label42.Width = 3.78125!
+        '
+        'Label247
+        '
+        Me.Label247.Height = 0.3333333!
+        Me.Label247.HyperLink = Nothing
+        Me.Label247.Left = 0.2013889!
+        Me.Label247.Name = "Label247"
+        Me.Label247.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+            "text-align: left; ddo-char-set: 1"
+        Me.Label247.Tag = ""
+        Me.Label247.Text = "Se va a necesitar más informacion para determinar su elegibilidad. Esta no puede " &
+            "determinarse, por ahora, debido a que falta la siguiente información:    " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label247.Top = 8.125!
+        Me.Label247.Width = 3.78125!
+        '
+        'Label25
+        '
+        Me.Label25.Height = 0.2083333!
+        Me.Label25.HyperLink = Nothing
+        Me.Label25.Left = 0.054!
+        Me.Label25.Name = "Label25"
+        Me.Label25.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+            "; ddo-char-set: 1"
+        Me.Label25.Tag = ""
+        Me.Label25.Text = "(DESTINARIO)"
+        Me.Label25.Top = 1.832!
+        Me.Label25.Width = 1.166667!
+        '
+        'Line265
+        '
+        Me.Line265.Height = 0.208333!
+        Me.Line265.Left = 0.09566664!
+        Me.Line265.LineWeight = 0.0!
+        Me.Line265.Name = "Line265"
+        Me.Line265.Tag = ""
+        Me.Line265.Top = 2.197!
+        Me.Line265.Width = 0!
+        Me.Line265.X1 = 0.09566664!
+        Me.Line265.X2 = 0.09566664!
+        Me.Line265.Y1 = 2.197!
+        Me.Line265.Y2 = 2.405333!
+        '
+        'Line266
+        '
+        Me.Line266.Height = 0!
+        Me.Line266.Left = 0.09566664!
+        Me.Line266.LineWeight = 0.0!
+        Me.Line266.Name = "Line266"
+        Me.Line266.Tag = ""
+        Me.Line266.Top = 2.197!
+        Me.Line266.Width = 0.2916666!
+        Me.Line266.X1 = 0.09566664!
+        Me.Line266.X2 = 0.3873332!
+        Me.Line266.Y1 = 2.197!
+        Me.Line266.Y2 = 2.197!
+        '
+        'Line267
+        '
+        Me.Line267.Height = 0.208333!
+        Me.Line267.Left = 0.09566664!
+        Me.Line267.LineWeight = 0.0!
+        Me.Line267.Name = "Line267"
+        Me.Line267.Tag = ""
+        Me.Line267.Top = 2.655334!
+        Me.Line267.Width = 0!
+        Me.Line267.X1 = 0.09566664!
+        Me.Line267.X2 = 0.09566664!
+        Me.Line267.Y1 = 2.655334!
+        Me.Line267.Y2 = 2.863667!
+        '
+        'Line268
+        '
+        Me.Line268.Height = 0!
+        Me.Line268.Left = 0.09566664!
+        Me.Line268.LineWeight = 0.0!
+        Me.Line268.Name = "Line268"
+        Me.Line268.Tag = ""
+        Me.Line268.Top = 2.863667!
+        Me.Line268.Width = 0.2916666!
+        Me.Line268.X1 = 0.09566664!
+        Me.Line268.X2 = 0.3873332!
+        Me.Line268.Y1 = 2.863667!
+        Me.Line268.Y2 = 2.863667!
+        '
+        'Line269
+        '
+        Me.Line269.Height = 0.208333!
+        Me.Line269.Left = 3.095667!
+        Me.Line269.LineWeight = 0.0!
+        Me.Line269.Name = "Line269"
+        Me.Line269.Tag = ""
+        Me.Line269.Top = 2.655334!
+        Me.Line269.Width = 0!
+        Me.Line269.X1 = 3.095667!
+        Me.Line269.X2 = 3.095667!
+        Me.Line269.Y1 = 2.655334!
+        Me.Line269.Y2 = 2.863667!
+        '
+        'Line270
+        '
+        Me.Line270.Height = 0!
+        Me.Line270.Left = 2.804!
+        Me.Line270.LineWeight = 0.0!
+        Me.Line270.Name = "Line270"
+        Me.Line270.Tag = ""
+        Me.Line270.Top = 2.863667!
+        Me.Line270.Width = 0.291667!
+        Me.Line270.X1 = 2.804!
+        Me.Line270.X2 = 3.095667!
+        Me.Line270.Y1 = 2.863667!
+        Me.Line270.Y2 = 2.863667!
+        '
+        'Line271
+        '
+        Me.Line271.Height = 0.208333!
+        Me.Line271.Left = 3.095667!
+        Me.Line271.LineWeight = 0.0!
+        Me.Line271.Name = "Line271"
+        Me.Line271.Tag = ""
+        Me.Line271.Top = 2.197!
+        Me.Line271.Width = 0!
+        Me.Line271.X1 = 3.095667!
+        Me.Line271.X2 = 3.095667!
+        Me.Line271.Y1 = 2.197!
+        Me.Line271.Y2 = 2.405333!
+        '
+        'Line272
+        '
+        Me.Line272.Height = 0!
+        Me.Line272.Left = 2.804!
+        Me.Line272.LineWeight = 0.0!
+        Me.Line272.Name = "Line272"
+        Me.Line272.Tag = ""
+        Me.Line272.Top = 2.197!
+        Me.Line272.Width = 0.291667!
+        Me.Line272.X1 = 2.804!
+        Me.Line272.X2 = 3.095667!
+        Me.Line272.Y1 = 2.197!
+        Me.Line272.Y2 = 2.197!
+        '
+        'Text281
+        '
+        Me.Text281.DataField = "FamilyName"
+        Me.Text281.Height = 0.1666667!
+        Me.Text281.Left = 0.2083!
+        Me.Text281.Name = "Text281"
+        Me.Text281.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+            "align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text281.Tag = ""
+        Me.Text281.Text = "FamilyName"
+        Me.Text281.Top = 2.25!
+        Me.Text281.Width = 2.833333!
+        '
+        'Text282
+        '
+        Me.Text282.DataField = "StreetAddress"
+        Me.Text282.Height = 0.1666667!
+        Me.Text282.Left = 0.2083!
+        Me.Text282.Name = "Text282"
+        Me.Text282.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+            "align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text282.Tag = ""
+        Me.Text282.Text = "StreetAddress"
+        Me.Text282.Top = 2.4583!
+        Me.Text282.Width = 2.833333!
+        '
+        'Text283
+        '
+        Me.Text283.DataField = "CityStateZip"
+        Me.Text283.Height = 0.1666667!
+        Me.Text283.Left = 0.2083!
+        Me.Text283.Name = "Text283"
+        Me.Text283.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
+            "align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text283.Tag = ""
+        Me.Text283.Text = "=([CityState]) & "" "" & (FormatField([ZipCode],""ZipCode""))"
+        Me.Text283.Top = 2.6667!
+        Me.Text283.Width = 2.833333!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1666667!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 4.292!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label2.Tag = ""
+        Me.Label2.Text = "Fecha:"
+        Me.Label2.Top = 0.04!
+        Me.Label2.Width = 1.333333!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0!
+        Me.Line3.Left = 5.659333!
+        Me.Line3.LineWeight = 0.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Tag = ""
+        Me.Line3.Top = 0.4370832!
+        Me.Line3.Width = 2.333333!
+        Me.Line3.X1 = 5.659333!
+        Me.Line3.X2 = 7.992666!
+        Me.Line3.Y1 = 0.4370832!
+        Me.Line3.Y2 = 0.4370832!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1666667!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 4.284634!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label4.Tag = ""
+        Me.Label4.Text = "Nombre del Caso:"
+        Me.Label4.Top = 0.2483337!
+        Me.Label4.Width = 1.333333!
+        '
+        'Line5
+        '
+        Me.Line5.Height = 0!
+        Me.Line5.Left = 5.659333!
+        Me.Line5.LineWeight = 0.0!
+        Me.Line5.Name = "Line5"
+        Me.Line5.Tag = ""
+        Me.Line5.Top = 0.6454165!
+        Me.Line5.Width = 2.333333!
+        Me.Line5.X1 = 5.659333!
+        Me.Line5.X2 = 7.992666!
+        Me.Line5.Y1 = 0.6454165!
+        Me.Line5.Y2 = 0.6454165!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1666667!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 4.284634!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label6.Tag = ""
+        Me.Label6.Text = "Número del Caso:"
+        Me.Label6.Top = 0.4566669!
+        Me.Label6.Width = 1.333333!
+        '
+        'Line7
+        '
+        Me.Line7.Height = 0!
+        Me.Line7.Left = 5.659333!
+        Me.Line7.LineWeight = 0.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Tag = ""
+        Me.Line7.Top = 0.8537498!
+        Me.Line7.Width = 2.333333!
+        Me.Line7.X1 = 5.659333!
+        Me.Line7.X2 = 7.992666!
+        Me.Line7.Y1 = 0.8537498!
+        Me.Line7.Y2 = 0.8537498!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1666667!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 4.284634!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "Nombre del Representante:"
+        Me.Label8.Top = 0.6650004!
+        Me.Label8.Width = 1.333333!
+        '
+        'Line9
+        '
+        Me.Line9.Height = 0!
+        Me.Line9.Left = 5.659333!
+        Me.Line9.LineWeight = 0.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Tag = ""
+        Me.Line9.Top = 1.062083!
+        Me.Line9.Width = 2.333333!
+        Me.Line9.X1 = 5.659333!
+        Me.Line9.X2 = 7.992666!
+        Me.Line9.Y1 = 1.062083!
+        Me.Line9.Y2 = 1.062083!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.1666667!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 4.284634!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label10.Tag = ""
+        Me.Label10.Text = "Firma del Representante:"
+        Me.Label10.Top = 0.8733335!
+        Me.Label10.Width = 1.333333!
+        '
+        'Line11
+        '
+        Me.Line11.Height = 0!
+        Me.Line11.Left = 5.659333!
+        Me.Line11.LineWeight = 0.0!
+        Me.Line11.Name = "Line11"
+        Me.Line11.Tag = ""
+        Me.Line11.Top = 1.270417!
+        Me.Line11.Width = 2.333333!
+        Me.Line11.X1 = 5.659333!
+        Me.Line11.X2 = 7.992666!
+        Me.Line11.Y1 = 1.270417!
+        Me.Line11.Y2 = 1.270417!
+        '
+        'Label12
+        '
+        Me.Label12.Height = 0.1666667!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 4.284634!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label12.Tag = ""
+        Me.Label12.Text = "Agencia:"
+        Me.Label12.Top = 1.081667!
+        Me.Label12.Width = 1.333333!
+        '
+        'Line13
+        '
+        Me.Line13.Height = 0!
+        Me.Line13.Left = 5.659333!
+        Me.Line13.LineWeight = 0.0!
+        Me.Line13.Name = "Line13"
+        Me.Line13.Tag = ""
+        Me.Line13.Top = 1.47875!
+        Me.Line13.Width = 2.333333!
+        Me.Line13.X1 = 5.659333!
+        Me.Line13.X2 = 7.992666!
+        Me.Line13.Y1 = 1.47875!
+        Me.Line13.Y2 = 1.47875!
+        '
+        'Label14
+        '
+        Me.Label14.Height = 0.1666667!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 4.284634!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label14.Tag = ""
+        Me.Label14.Text = "Telefono:"
+        Me.Label14.Top = 1.29!
+        Me.Label14.Width = 1.333333!
+        '
+        'Line15
+        '
+        Me.Line15.Height = 0!
+        Me.Line15.Left = 5.659333!
+        Me.Line15.LineWeight = 0.0!
+        Me.Line15.Name = "Line15"
+        Me.Line15.Tag = ""
+        Me.Line15.Top = 1.687083!
+        Me.Line15.Width = 2.333333!
+        Me.Line15.X1 = 5.659333!
+        Me.Line15.X2 = 7.992666!
+        Me.Line15.Y1 = 1.687083!
+        Me.Line15.Y2 = 1.687083!
+        '
+        'Label16
+        '
+        Me.Label16.Height = 0.1666667!
+        Me.Label16.HyperLink = Nothing
+        Me.Label16.Left = 4.284634!
+        Me.Label16.Name = "Label16"
+        Me.Label16.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; t" &
+            "ext-align: left; ddo-char-set: 1"
+        Me.Label16.Tag = ""
+        Me.Label16.Text = "Dirección:"
+        Me.Label16.Top = 1.498333!
+        Me.Label16.Width = 1.333333!
+        '
+        'Line17
+        '
+        Me.Line17.Height = 0!
+        Me.Line17.Left = 5.659333!
+        Me.Line17.LineWeight = 0.0!
+        Me.Line17.Name = "Line17"
+        Me.Line17.Tag = ""
+        Me.Line17.Top = 1.895417!
+        Me.Line17.Width = 2.333333!
+        Me.Line17.X1 = 5.659333!
+        Me.Line17.X2 = 7.992666!
+        Me.Line17.Y1 = 1.895417!
+        Me.Line17.Y2 = 1.895417!
+        '
+        'Line298
+        '
+        Me.Line298.Height = 0!
+        Me.Line298.Left = 5.659!
+        Me.Line298.LineWeight = 0.0!
+        Me.Line298.Name = "Line298"
+        Me.Line298.Tag = ""
+        Me.Line298.Top = 0.207!
+        Me.Line298.Width = 2.333333!
+        Me.Line298.X1 = 5.659!
+        Me.Line298.X2 = 7.992333!
+        Me.Line298.Y1 = 0.207!
+        Me.Line298.Y2 = 0.207!
+        '
+        'Comments
+        '
+        Me.Comments.DataField = "Comments"
+        Me.Comments.Height = 2.5!
+        Me.Comments.Left = 4.375!
+        Me.Comments.Name = "Comments"
+        Me.Comments.Style = "background-color: White; color: Black; font-family: Times New Roman; font-weight:" &
+            " normal; text-align: left; ddo-char-set: 1"
+        Me.Comments.Tag = ""
+        Me.Comments.Text = "Comments"
+        Me.Comments.Top = 6.9583!
+        Me.Comments.Width = 3.458333!
+        '
+        'PageFooter1
+        '
+        Me.PageFooter1.Height = 0.0!
+        Me.PageFooter1.Name = "PageFooter1"
+        '
+        'GroupHeader1
+        '
+        Me.GroupHeader1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label3, Me.Label5})
+        Me.GroupHeader1.Height = 0.3333333!
+        Me.GroupHeader1.Name = "GroupHeader1"
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.3333333!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0.0833!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "color: Black; font-size: 20pt; font-weight: bold; text-align: left"
+        Me.Label3.Tag = ""
+        Me.Label3.Text = "NOTIFICACION DE ACCIÓN"
+        Me.Label3.Top = 0.0!
+        Me.Label3.Width = 3.916667!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.2083333!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 4.25!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "color: Black; font-family: Times New Roman; font-weight: bold; text-align: right"
+        Me.Label5.Tag = ""
+        Me.Label5.Text = "CALWORKS Cuidado Infantil - STAGE 1"
+        Me.Label5.Top = 0.0833!
+        Me.Label5.Width = 3.208333!
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label55, Me.Label48, Me.Label45, Me.Label109, Me.Label50, Me.Label7, Me.Label1, Me.Box11, Me.Label9, Me.Label11, Me.Label13, Me.Label17, Me.Label18, Me.Label19, Me.Label20, Me.Label15, Me.Label23, Me.Label27, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label311, Me.Label35, Me.Label36, Me.Label37, Me.Label38, Me.Label24, Me.Label26, Me.Label41, Me.Label28, Me.Label39, Me.Label313, Me.Label49, Me.Label52, Me.Label59, Me.Label60, Me.Label61, Me.Label62, Me.Label63, Me.Label66, Me.Label67, Me.Label68, Me.Label69, Me.Label72, Me.Label73, Me.Label74, Me.Label75, Me.Label76, Me.Label78, Me.Label79, Me.Label82, Me.Line83, Me.Label85, Me.Label87, Me.Label89, Me.Label91, Me.Line92, Me.Label93, Me.Line94, Me.Line95, Me.Line96, Me.Line97, Me.Line98, Me.Label102, Me.Label104, Me.Label105, Me.Line106, Me.Line107, Me.Label110, Me.Line111, Me.Line112, Me.Line113, Me.Line114, Me.Line115, Me.Line116, Me.Line117, Me.Line118, Me.Line119, Me.Label120, Me.Label121, Me.Label122, Me.Label123, Me.Label124, Me.Label125, Me.Label126, Me.Label127, Me.Label128, Me.Label131, Me.Label132, Me.Line133, Me.Line134, Me.Line135, Me.Line136, Me.Label137, Me.Label138, Me.Label139, Me.Label140, Me.Label141, Me.Line142, Me.txtHearingAddress1, Me.txtHearingAddress2, Me.txtHearingCityStateZipCode, Me.txtLocalLegalAidAddress1, Me.txtLocalLegalAidAddress, Me.txtLocalLegalAidCityStateZipCode, Me.Label314, Me.Label40, Me.Label44, Me.Label46, Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4, Me.CheckBox5, Me.CheckBox6, Me.CheckBox7, Me.CheckBox8, Me.CheckBox9, Me.CheckBox10})
+        Me.GroupFooter1.Height = 10.16667!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        '
+        'Label55
+        '
+        Me.Label55.Height = 0.9166667!
+        Me.Label55.HyperLink = Nothing
+        Me.Label55.Left = 0.0!
+        Me.Label55.Name = "Label55"
+        Me.Label55.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label55.Tag = ""
+        Me.Label55.Text = resources.GetString("Label55.Text")
+        Me.Label55.Top = 9.083333!
+        Me.Label55.Width = 4.097!
+        '
+        'Label48
+        '
+        Me.Label48.Height = 0.75!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 0.0!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label48.Tag = ""
+        Me.Label48.Text = resources.GetString("Label48.Text")
+        Me.Label48.Top = 8.083333!
+        Me.Label48.Width = 3.888668!
+        '
+        'Label45
+        '
+        Me.Label45.Height = 0.5!
+        Me.Label45.HyperLink = Nothing
+        Me.Label45.Left = 0.0!
+        Me.Label45.Name = "Label45"
+        Me.Label45.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label45.Tag = ""
+        Me.Label45.Text = resources.GetString("Label45.Text")
+        Me.Label45.Top = 7.583333!
+        Me.Label45.Width = 4.138668!
+        '
+        'Label109
+        '
+        Me.Label109.Height = 0.125!
+        Me.Label109.HyperLink = Nothing
+        Me.Label109.Left = 4.291646!
+        Me.Label109.Name = "Label109"
+        Me.Label109.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label109.Tag = ""
+        Me.Label109.Text = "NOMBRE DE LA PERSONA A  A QUIEN LE NEGARON, CAMBIARON O PARRON LOS BENEFICIOS"
+        Me.Label109.Top = 6.875!
+        Me.Label109.Width = 3.708343!
+        '
+        'Label50
+        '
+        Me.Label50.Height = 0.25!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 0.0!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label50.Tag = ""
+        Me.Label50.Text = "                                       La oficina de bienestar le dará inform" &
+    "ación cuando usted la pida."
+        Me.Label50.Top = 8.833333!
+        Me.Label50.Width = 3.888668!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.75!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 0.04166669!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left"
+        Me.Label7.Tag = ""
+        Me.Label7.Text = resources.GetString("Label7.Text")
+        Me.Label7.Top = 0.2916667!
+        Me.Label7.Width = 4.055334!
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.25!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0.04166669!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Black; font-size: 14pt; font-weight: bold; text-align: left"
+        Me.Label1.Tag = ""
+        Me.Label1.Text = "SU DERECHO A UNA AUDIENCIA"
+        Me.Label1.Top = 0.04166668!
+        Me.Label1.Width = 4.055334!
+        '
+        'Box11
+        '
+        Me.Box11.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Height = 1.083333!
+        Me.Box11.Left = 0.0!
+        Me.Box11.Name = "Box11"
+        Me.Box11.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Box11.Tag = ""
+        Me.Box11.Top = 0.0!
+        Me.Box11.Width = 4.138668!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.4583333!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 0.0!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label9.Tag = ""
+        Me.Label9.Text = resources.GetString("Label9.Text")
+        Me.Label9.Top = 1.208333!
+        Me.Label9.Width = 4.138668!
+        '
+        'Label11
+        '
+        Me.Label11.Height = 0.2916667!
+        Me.Label11.HyperLink = Nothing
+        Me.Label11.Left = 0.1666671!
+        Me.Label11.Name = "Label11"
+        Me.Label11.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label11.Tag = ""
+        Me.Label11.Text = "Su asistencia monetaria/Medi-Cal no cambiará mientras espera a que se lleve a cabo" &
+    " la audiencia."
+        Me.Label11.Top = 1.666667!
+        Me.Label11.Width = 3.472!
+        '
+        'Label13
+        '
+        Me.Label13.Height = 0.2916667!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 0.1666671!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label13.Tag = ""
+        Me.Label13.Text = "Es posible que sus servicios de cuidado de niños no cambien mientras espera a que s" &
+    "e lleve a cabo la audiencia." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label13.Top = 1.958333!
+        Me.Label13.Width = 3.472!
+        '
+        'Label17
+        '
+        Me.Label17.Height = 0.4583333!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 0.1666671!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label17.Tag = ""
+        Me.Label17.Text = "Sus estampillas para comida no cambiarán mientras espera a que se lleve a cabo la " &
+    "audiencia o hasta el final de su período de certificación, lo que ocurra antes." &
+    "" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label17.Top = 2.25!
+        Me.Label17.Width = 3.472!
+        '
+        'Label18
+        '
+        Me.Label18.Height = 0.2916667!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 0.0!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label18.Tag = ""
+        Me.Label18.Text = "*"
+        Me.Label18.Top = 1.666667!
+        Me.Label18.Width = 0.1386668!
+        '
+        'Label19
+        '
+        Me.Label19.Height = 0.2916667!
+        Me.Label19.HyperLink = Nothing
+        Me.Label19.Left = 0.0!
+        Me.Label19.Name = "Label19"
+        Me.Label19.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label19.Tag = ""
+        Me.Label19.Text = "*"
+        Me.Label19.Top = 1.958333!
+        Me.Label19.Width = 0.1386668!
+        '
+        'Label20
+        '
+        Me.Label20.Height = 0.4583333!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 0.0!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label20.Tag = ""
+        Me.Label20.Text = "*"
+        Me.Label20.Top = 2.25!
+        Me.Label20.Width = 0.1386668!
+        '
+        'Label15
+        '
+        Me.Label15.Height = 0.75!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 0.0!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label15.Tag = ""
+        Me.Label15.Text = resources.GetString("Label15.Text")
+        Me.Label15.Top = 2.833333!
+        Me.Label15.Width = 3.972!
+        '
+        'Label23
+        '
+        Me.Label23.Height = 0.1666667!
+        Me.Label23.HyperLink = Nothing
+        Me.Label23.Left = 0.208334!
+        Me.Label23.Name = "Label23"
+        Me.Label23.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label23.Tag = ""
+        Me.Label23.Text = "Asist. monetaria"
+        Me.Label23.Top = 3.625!
+        Me.Label23.Width = 0.9720001!
+        '
+        'Label27
+        '
+        Me.Label27.Height = 0.1666667!
+        Me.Label27.HyperLink = Nothing
+        Me.Label27.Left = 1.458334!
+        Me.Label27.Name = "Label27"
+        Me.Label27.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label27.Tag = ""
+        Me.Label27.Text = "Estamp. para comida"
+        Me.Label27.Top = 3.625!
+        Me.Label27.Width = 1.263667!
+        '
+        'Label29
+        '
+        Me.Label29.Height = 0.1666667!
+        Me.Label29.HyperLink = Nothing
+        Me.Label29.Left = 3.042001!
+        Me.Label29.Name = "Label29"
+        Me.Label29.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label29.Tag = ""
+        Me.Label29.Text = "Cuidado de niños"
+        Me.Label29.Top = 3.63!
+        Me.Label29.Width = 1.055333!
+        '
+        'Label30
+        '
+        Me.Label30.Height = 0.1666667!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 0.0!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label30.Tag = ""
+        Me.Label30.Text = "Mientras que espera la decisión de una audiencia relacionada a:"
+        Me.Label30.Top = 3.916667!
+        Me.Label30.Width = 4.138668!
+        '
+        'Label31
+        '
+        Me.Label31.Height = 0.1666667!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 0.0!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left; text-decoration" &
+            ": underline"
+        Me.Label31.Tag = ""
+        Me.Label31.Text = "Programa para la Transición de la Asistencia Pública al Trabajo"
+        Me.Label31.Top = 4.083333!
+        Me.Label31.Width = 4.138668!
+        '
+        'Label32
+        '
+        Me.Label32.Height = 0.1666667!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 0.0!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label32.Tag = ""
+        Me.Label32.Text = "No tiene que participar en las actividades."
+        Me.Label32.Top = 4.458333!
+        Me.Label32.Width = 3.972!
+        '
+        'Label33
+        '
+        Me.Label33.Height = 0.2916667!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 0.1666671!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label33.Tag = ""
+        Me.Label33.Text = "Para recibir esos servicios de apoyo, tiene que participar en la actvidad en que e" &
+    "l condado le pidió que participara." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label33.Top = 5.5!
+        Me.Label33.Width = 3.763668!
+        '
+        'Label311
+        '
+        Me.Label311.Height = 0.4583333!
+        Me.Label311.HyperLink = Nothing
+        Me.Label311.Left = 0.1666671!
+        Me.Label311.Name = "Label311"
+        Me.Label311.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label311.Tag = ""
+        Me.Label311.Text = resources.GetString("Label311.Text")
+        Me.Label311.Top = 5.791667!
+        Me.Label311.Width = 3.763668!
+        '
+        'Label35
+        '
+        Me.Label35.Height = 0.2916667!
+        Me.Label35.HyperLink = Nothing
+        Me.Label35.Left = 0.0!
+        Me.Label35.Name = "Label35"
+        Me.Label35.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label35.Tag = ""
+        Me.Label35.Text = "*"
+        Me.Label35.Top = 5.5!
+        Me.Label35.Width = 0.1386668!
+        '
+        'Label36
+        '
+        Me.Label36.Height = 0.4583333!
+        Me.Label36.HyperLink = Nothing
+        Me.Label36.Left = 0.0!
+        Me.Label36.Name = "Label36"
+        Me.Label36.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label36.Tag = ""
+        Me.Label36.Text = "*"
+        Me.Label36.Top = 5.791667!
+        Me.Label36.Width = 0.1386668!
+        '
+        'Label37
+        '
+        Me.Label37.Height = 0.3333333!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 0.0!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left; text-decoration" &
+            ": underline"
+        Me.Label37.Tag = ""
+        Me.Label37.Text = "Cal-Learn (un programa de California para la educación de los" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "padres adolescentes que reciben" &
+    " asistencia monetaria):"
+        Me.Label37.Top = 6.333333!
+        Me.Label37.Width = 4.138668!
+        '
+        'Label38
+        '
+        Me.Label38.Height = 0.2916667!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 0.1666671!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label38.Tag = ""
+        Me.Label38.Text = "No puede participar en el Programa de Cal-Learn si le dijimos que no le podemos a" &
+    "sistir."
+        Me.Label38.Top = 6.666667!
+        Me.Label38.Width = 3.555333!
+        '
+        'Label24
+        '
+        Me.Label24.Height = 0.2916667!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 0.1666671!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label24.Tag = ""
+        Me.Label24.Text = "Solamente pagaremos los servicios de apoyo de Cal-Learn si se trata de una activid" &
+    "ad aprobada."
+        Me.Label24.Top = 6.958333!
+        Me.Label24.Width = 3.555333!
+        '
+        'Label26
+        '
+        Me.Label26.Height = 0.2916667!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 0.0!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label26.Tag = ""
+        Me.Label26.Text = "*"
+        Me.Label26.Top = 6.666667!
+        Me.Label26.Width = 0.1386668!
+        '
+        'Label41
+        '
+        Me.Label41.Height = 0.2916667!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 0.0!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label41.Tag = ""
+        Me.Label41.Text = "*"
+        Me.Label41.Top = 6.958333!
+        Me.Label41.Width = 0.1386668!
+        '
+        'Label28
+        '
+        Me.Label28.Height = 0.1666667!
+        Me.Label28.HyperLink = Nothing
+        Me.Label28.Left = 0.0!
+        Me.Label28.Name = "Label28"
+        Me.Label28.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label28.Tag = ""
+        Me.Label28.Text = "OTRA INFORMACION"
+        Me.Label28.Top = 7.375!
+        Me.Label28.Width = 4.138668!
+        '
+        'Label39
+        '
+        Me.Label39.Height = 0.1666667!
+        Me.Label39.HyperLink = Nothing
+        Me.Label39.Left = 0.0!
+        Me.Label39.Name = "Label39"
+        Me.Label39.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label39.Tag = ""
+        Me.Label39.Text = "Miembros de planes de cuidado médico administrado de Medi-Cal:"
+        Me.Label39.Top = 7.583333!
+        Me.Label39.Width = 3.180333!
+        '
+        'Label313
+        '
+        Me.Label313.Height = 0.125!
+        Me.Label313.HyperLink = Nothing
+        Me.Label313.Left = 0.0!
+        Me.Label313.Name = "Label313"
+        Me.Label313.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label313.Tag = ""
+        Me.Label313.Text = "Mantenimiento de niños y/o en relación al cuidado de la salud:"
+        Me.Label313.Top = 8.083333!
+        Me.Label313.Width = 3.013668!
+        '
+        'Label49
+        '
+        Me.Label49.Height = 0.125!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 0.0!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label49.Tag = ""
+        Me.Label49.Text = "Planificación familiar:"
+        Me.Label49.Top = 8.833333!
+        Me.Label49.Width = 1.055333!
+        '
+        'Label52
+        '
+        Me.Label52.Height = 0.125!
+        Me.Label52.HyperLink = Nothing
+        Me.Label52.Left = 0.0!
+        Me.Label52.Name = "Label52"
+        Me.Label52.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label52.Tag = ""
+        Me.Label52.Text = "Expediente de audiencia:"
+        Me.Label52.Top = 9.083333!
+        Me.Label52.Width = 1.222!
+        '
+        'Label59
+        '
+        Me.Label59.Height = 0.2916667!
+        Me.Label59.HyperLink = Nothing
+        Me.Label59.Left = 0.0!
+        Me.Label59.Name = "Label59"
+        Me.Label59.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label59.Tag = ""
+        Me.Label59.Text = "Es posible que reciba pagos en relación al cuidado de niños para trabajar y parti" &
+    "cipar en actividades aprobadas por el condado antes de esta notificación."
+        Me.Label59.Top = 4.625!
+        Me.Label59.Width = 3.972!
+        '
+        'Label60
+        '
+        Me.Label60.Height = 0.2916667!
+        Me.Label60.HyperLink = Nothing
+        Me.Label60.Left = 0.0!
+        Me.Label60.Name = "Label60"
+        Me.Label60.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label60.Tag = ""
+        Me.Label60.Text = "Si le dijimos que los pagos para sus otros servicios de apoyo pararían, no recibirá" &
+    " más pagos, aunque participe en la actividad."
+        Me.Label60.Top = 4.916667!
+        Me.Label60.Width = 3.972!
+        '
+        'Label61
+        '
+        Me.Label61.Height = 0.2916667!
+        Me.Label61.HyperLink = Nothing
+        Me.Label61.Left = 0.0!
+        Me.Label61.Name = "Label61"
+        Me.Label61.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label61.Tag = ""
+        Me.Label61.Text = "Si le dijimos que pagaríamos sus otros servicios de apoyo, se le pagarán de acuerdo" &
+    " a la cantidad y de la manera que le indicamos en esta notificación."
+        Me.Label61.Top = 5.208333!
+        Me.Label61.Width = 3.972!
+        '
+        'Label62
+        '
+        Me.Label62.Height = 0.25!
+        Me.Label62.HyperLink = Nothing
+        Me.Label62.Left = 4.249979!
+        Me.Label62.Name = "Label62"
+        Me.Label62.Style = "color: Black; font-size: 14pt; font-weight: bold; text-align: left"
+        Me.Label62.Tag = ""
+        Me.Label62.Text = "PARA SOLICITAR UNA AUDIENCIA:"
+        Me.Label62.Top = 0.04166668!
+        Me.Label62.Width = 3.76401!
+        '
+        'Label63
+        '
+        Me.Label63.Height = 0.1666667!
+        Me.Label63.HyperLink = Nothing
+        Me.Label63.Left = 4.416646!
+        Me.Label63.Name = "Label63"
+        Me.Label63.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label63.Tag = ""
+        Me.Label63.Text = "Complete esta página."
+        Me.Label63.Top = 0.3333333!
+        Me.Label63.Width = 3.563343!
+        '
+        'Label66
+        '
+        Me.Label66.Height = 0.2916667!
+        Me.Label66.HyperLink = Nothing
+        Me.Label66.Left = 4.416646!
+        Me.Label66.Name = "Label66"
+        Me.Label66.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label66.Tag = ""
+        Me.Label66.Text = "Haga una copia de ambos lados de esta hoja para sus expedientes.  Si la pide, su " &
+    "trabajador le dará una copia de esta hoja."
+        Me.Label66.Top = 0.5!
+        Me.Label66.Width = 3.583343!
+        '
+        'Label67
+        '
+        Me.Label67.Height = 0.1666667!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 4.416646!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label67.Tag = ""
+        Me.Label67.Text = "Envíe o lleve esta hoja a:"
+        Me.Label67.Top = 0.7916667!
+        Me.Label67.Width = 3.597342!
+        '
+        'Label68
+        '
+        Me.Label68.Height = 0.5833333!
+        Me.Label68.HyperLink = Nothing
+        Me.Label68.Left = 4.416646!
+        Me.Label68.Name = "Label68"
+        Me.Label68.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label68.Tag = ""
+        Me.Label68.Text = "O" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Llame gratuitamente al: 1-800-952-5253. Las personas sordas/co" &
+    "n problemas del habla que usan TDD* pueden llamar al 1-800-952-8349."
+        Me.Label68.Top = 1.541667!
+        Me.Label68.Width = 3.597342!
+        '
+        'Label69
+        '
+        Me.Label69.Height = 0.8333333!
+        Me.Label69.HyperLink = Nothing
+        Me.Label69.Left = 4.249979!
+        Me.Label69.Name = "Label69"
+        Me.Label69.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label69.Tag = ""
+        Me.Label69.Text = resources.GetString("Label69.Text")
+        Me.Label69.Top = 2.125!
+        Me.Label69.Width = 3.75001!
+        '
+        'Label72
+        '
+        Me.Label72.Height = 0.2916667!
+        Me.Label72.HyperLink = Nothing
+        Me.Label72.Left = 4.249979!
+        Me.Label72.Name = "Label72"
+        Me.Label72.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label72.Tag = ""
+        Me.Label72.Text = "Si no quiere ir a la audiencia solo, puede llevar a un amigo o a otra persona con " &
+    "usted."
+        Me.Label72.Top = 3.541667!
+        Me.Label72.Width = 3.764009!
+        '
+        'Label73
+        '
+        Me.Label73.Height = 0.1666667!
+        Me.Label73.HyperLink = Nothing
+        Me.Label73.Left = 4.249979!
+        Me.Label73.Name = "Label73"
+        Me.Label73.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label73.Tag = ""
+        Me.Label73.Text = "*"
+        Me.Label73.Top = 0.3333333!
+        Me.Label73.Width = 0.1386668!
+        '
+        'Label74
+        '
+        Me.Label74.Height = 0.2916667!
+        Me.Label74.HyperLink = Nothing
+        Me.Label74.Left = 4.249979!
+        Me.Label74.Name = "Label74"
+        Me.Label74.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label74.Tag = ""
+        Me.Label74.Text = "*"
+        Me.Label74.Top = 0.5!
+        Me.Label74.Width = 0.1386668!
+        '
+        'Label75
+        '
+        Me.Label75.Height = 0.1666667!
+        Me.Label75.HyperLink = Nothing
+        Me.Label75.Left = 4.249979!
+        Me.Label75.Name = "Label75"
+        Me.Label75.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label75.Tag = ""
+        Me.Label75.Text = "*"
+        Me.Label75.Top = 0.7916667!
+        Me.Label75.Width = 0.1386668!
+        '
+        'Label76
+        '
+        Me.Label76.Height = 0.4166667!
+        Me.Label76.HyperLink = Nothing
+        Me.Label76.Left = 4.249979!
+        Me.Label76.Name = "Label76"
+        Me.Label76.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label76.Tag = ""
+        Me.Label76.Text = "*"
+        Me.Label76.Top = 1.708333!
+        Me.Label76.Width = 0.1386668!
+        '
+        'Label78
+        '
+        Me.Label78.Height = 0.1666667!
+        Me.Label78.HyperLink = Nothing
+        Me.Label78.Left = 4.249979!
+        Me.Label78.Name = "Label78"
+        Me.Label78.Style = "color: Black; font-weight: bold; text-align: center"
+        Me.Label78.Tag = ""
+        Me.Label78.Text = "PETICION PARA UNA AUDIENCIA"
+        Me.Label78.Top = 3.875!
+        Me.Label78.Width = 3.764009!
+        '
+        'Label79
+        '
+        Me.Label79.Height = 0.2916667!
+        Me.Label79.HyperLink = Nothing
+        Me.Label79.Left = 4.249979!
+        Me.Label79.Name = "Label79"
+        Me.Label79.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label79.Tag = ""
+        Me.Label79.Text = "Deseo solicitar una audiencia a causa de una acción tomada por el Departamento de " &
+    "Bienestar Público del Condado de"
+        Me.Label79.Top = 4.083333!
+        Me.Label79.Width = 3.222!
+        '
+        'Label82
+        '
+        Me.Label82.Height = 0.1666667!
+        Me.Label82.HyperLink = Nothing
+        Me.Label82.Left = 6.958315!
+        Me.Label82.Name = "Label82"
+        Me.Label82.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label82.Tag = ""
+        Me.Label82.Text = "acerca de mi(s):"
+        Me.Label82.Top = 4.375!
+        Me.Label82.Width = 1.055333!
+        '
+        'Line83
+        '
+        Me.Line83.Height = 0!
+        Me.Line83.Left = 4.249979!
+        Me.Line83.LineWeight = 0.0!
+        Me.Line83.Name = "Line83"
+        Me.Line83.Tag = ""
+        Me.Line83.Top = 4.541667!
+        Me.Line83.Width = 2.625!
+        Me.Line83.X1 = 4.249979!
+        Me.Line83.X2 = 6.874979!
+        Me.Line83.Y1 = 4.541667!
+        Me.Line83.Y2 = 4.541667!
+        '
+        'Label85
+        '
+        Me.Label85.Height = 0.1666667!
+        Me.Label85.HyperLink = Nothing
+        Me.Label85.Left = 4.416646!
+        Me.Label85.Name = "Label85"
+        Me.Label85.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label85.Tag = ""
+        Me.Label85.Text = "Asistencia monetaria"
+        Me.Label85.Top = 4.583333!
+        Me.Label85.Width = 1.222!
+        '
+        'Label87
+        '
+        Me.Label87.Height = 0.1666667!
+        Me.Label87.HyperLink = Nothing
+        Me.Label87.Left = 5.916646!
+        Me.Label87.Name = "Label87"
+        Me.Label87.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label87.Tag = ""
+        Me.Label87.Text = "Estamp. para comida"
+        Me.Label87.Top = 4.583333!
+        Me.Label87.Width = 1.263667!
+        '
+        'Label89
+        '
+        Me.Label89.Height = 0.1666667!
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = 7.437989!
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label89.Tag = ""
+        Me.Label89.Text = "Medi-Cal"
+        Me.Label89.Top = 4.583001!
+        Me.Label89.Width = 0.5620003!
+        '
+        'Label91
+        '
+        Me.Label91.Height = 0.1666667!
+        Me.Label91.HyperLink = Nothing
+        Me.Label91.Left = 4.416646!
+        Me.Label91.Name = "Label91"
+        Me.Label91.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label91.Tag = ""
+        Me.Label91.Text = "Otro (anote)"
+        Me.Label91.Top = 4.791667!
+        Me.Label91.Width = 0.6803334!
+        '
+        'Line92
+        '
+        Me.Line92.Height = 0!
+        Me.Line92.Left = 5.166646!
+        Me.Line92.LineWeight = 0.0!
+        Me.Line92.Name = "Line92"
+        Me.Line92.Tag = ""
+        Me.Line92.Top = 4.958333!
+        Me.Line92.Width = 2.833343!
+        Me.Line92.X1 = 5.166646!
+        Me.Line92.X2 = 7.999989!
+        Me.Line92.Y1 = 4.958333!
+        Me.Line92.Y2 = 4.958333!
+        '
+        'Label93
+        '
+        Me.Label93.Height = 0.1666667!
+        Me.Label93.HyperLink = Nothing
+        Me.Label93.Left = 4.249979!
+        Me.Label93.Name = "Label93"
+        Me.Label93.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label93.Tag = ""
+        Me.Label93.Text = "La rázon es la siguiente:"
+        Me.Label93.Top = 5.0!
+        Me.Label93.Width = 1.472!
+        '
+        'Line94
+        '
+        Me.Line94.Height = 0!
+        Me.Line94.Left = 5.791646!
+        Me.Line94.LineWeight = 0.0!
+        Me.Line94.Name = "Line94"
+        Me.Line94.Tag = ""
+        Me.Line94.Top = 5.166667!
+        Me.Line94.Width = 2.208343!
+        Me.Line94.X1 = 5.791646!
+        Me.Line94.X2 = 7.999989!
+        Me.Line94.Y1 = 5.166667!
+        Me.Line94.Y2 = 5.166667!
+        '
+        'Line95
+        '
+        Me.Line95.Height = 0!
+        Me.Line95.Left = 4.249979!
+        Me.Line95.LineWeight = 0.0!
+        Me.Line95.Name = "Line95"
+        Me.Line95.Tag = ""
+        Me.Line95.Top = 5.375!
+        Me.Line95.Width = 3.75001!
+        Me.Line95.X1 = 4.249979!
+        Me.Line95.X2 = 7.999989!
+        Me.Line95.Y1 = 5.375!
+        Me.Line95.Y2 = 5.375!
+        '
+        'Line96
+        '
+        Me.Line96.Height = 0!
+        Me.Line96.Left = 4.249979!
+        Me.Line96.LineWeight = 0.0!
+        Me.Line96.Name = "Line96"
+        Me.Line96.Tag = ""
+        Me.Line96.Top = 5.583333!
+        Me.Line96.Width = 3.75001!
+        Me.Line96.X1 = 4.249979!
+        Me.Line96.X2 = 7.999989!
+        Me.Line96.Y1 = 5.583333!
+        Me.Line96.Y2 = 5.583333!
+        '
+        'Line97
+        '
+        Me.Line97.Height = 0!
+        Me.Line97.Left = 4.249979!
+        Me.Line97.LineWeight = 0.0!
+        Me.Line97.Name = "Line97"
+        Me.Line97.Tag = ""
+        Me.Line97.Top = 5.791667!
+        Me.Line97.Width = 3.75001!
+        Me.Line97.X1 = 4.249979!
+        Me.Line97.X2 = 7.999989!
+        Me.Line97.Y1 = 5.791667!
+        Me.Line97.Y2 = 5.791667!
+        '
+        'Line98
+        '
+        Me.Line98.Height = 0!
+        Me.Line98.Left = 4.249979!
+        Me.Line98.LineWeight = 0.0!
+        Me.Line98.Name = "Line98"
+        Me.Line98.Tag = ""
+        Me.Line98.Top = 6.0!
+        Me.Line98.Width = 3.75001!
+        Me.Line98.X1 = 4.249979!
+        Me.Line98.X2 = 7.999989!
+        Me.Line98.Y1 = 6.0!
+        Me.Line98.Y2 = 6.0!
+        '
+        'Label102
+        '
+        Me.Label102.Height = 0.1666667!
+        Me.Label102.HyperLink = Nothing
+        Me.Label102.Left = 4.416646!
+        Me.Label102.Name = "Label102"
+        Me.Label102.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label102.Tag = ""
+        Me.Label102.Text = "Si necesita más espacio, marque aquí y adjunte otra hoja."
+        Me.Label102.Top = 6.041667!
+        Me.Label102.Width = 3.597343!
+        '
+        'Label104
+        '
+        Me.Label104.Height = 0.4583333!
+        Me.Label104.HyperLink = Nothing
+        Me.Label104.Left = 4.416646!
+        Me.Label104.Name = "Label104"
+        Me.Label104.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label104.Tag = ""
+        Me.Label104.Text = "Necesito que el estado me proporcione un intérprete gratuitamente. (Un familiar o " &
+    "un amigo no puede actuar como intérprete de usted en la audiencia.)"
+        Me.Label104.Top = 6.208333!
+        Me.Label104.Width = 3.597343!
+        '
+        'Label105
+        '
+        Me.Label105.Height = 0.1666667!
+        Me.Label105.HyperLink = Nothing
+        Me.Label105.Left = 4.416646!
+        Me.Label105.Name = "Label105"
+        Me.Label105.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label105.Tag = ""
+        Me.Label105.Text = "Mi idioma o dialecto es el:"
+        Me.Label105.Top = 6.666667!
+        Me.Label105.Width = 1.305333!
+        '
+        'Line106
+        '
+        Me.Line106.Height = 0!
+        Me.Line106.Left = 5.791646!
+        Me.Line106.LineWeight = 0.0!
+        Me.Line106.Name = "Line106"
+        Me.Line106.Tag = ""
+        Me.Line106.Top = 6.833333!
+        Me.Line106.Width = 2.208343!
+        Me.Line106.X1 = 5.791646!
+        Me.Line106.X2 = 7.999989!
+        Me.Line106.Y1 = 6.833333!
+        Me.Line106.Y2 = 6.833333!
+        '
+        'Line107
+        '
+        Me.Line107.Height = 0!
+        Me.Line107.Left = 4.249979!
+        Me.Line107.LineWeight = 0.0!
+        Me.Line107.Name = "Line107"
+        Me.Line107.Tag = ""
+        Me.Line107.Top = 6.875!
+        Me.Line107.Width = 3.75001!
+        Me.Line107.X1 = 4.249979!
+        Me.Line107.X2 = 7.999989!
+        Me.Line107.Y1 = 6.875!
+        Me.Line107.Y2 = 6.875!
+        '
+        'Label110
+        '
+        Me.Label110.Height = 0.125!
+        Me.Label110.HyperLink = Nothing
+        Me.Label110.Left = 4.291646!
+        Me.Label110.Name = "Label110"
+        Me.Label110.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label110.Tag = ""
+        Me.Label110.Text = "FECHA DE NACIMIENTO"
+        Me.Label110.Top = 7.125!
+        Me.Label110.Width = 2.388667!
+        '
+        'Line111
+        '
+        Me.Line111.Height = 0!
+        Me.Line111.Left = 4.249979!
+        Me.Line111.LineWeight = 0.0!
+        Me.Line111.Name = "Line111"
+        Me.Line111.Tag = ""
+        Me.Line111.Top = 7.125!
+        Me.Line111.Width = 3.75001!
+        Me.Line111.X1 = 4.249979!
+        Me.Line111.X2 = 7.999989!
+        Me.Line111.Y1 = 7.125!
+        Me.Line111.Y2 = 7.125!
+        '
+        'Line112
+        '
+        Me.Line112.Height = 0.25!
+        Me.Line112.Left = 6.874979!
+        Me.Line112.LineWeight = 0.0!
+        Me.Line112.Name = "Line112"
+        Me.Line112.Tag = ""
+        Me.Line112.Top = 7.125!
+        Me.Line112.Width = 0!
+        Me.Line112.X1 = 6.874979!
+        Me.Line112.X2 = 6.874979!
+        Me.Line112.Y1 = 7.125!
+        Me.Line112.Y2 = 7.375!
+        '
+        'Line113
+        '
+        Me.Line113.Height = 0!
+        Me.Line113.Left = 4.249979!
+        Me.Line113.LineWeight = 0.0!
+        Me.Line113.Name = "Line113"
+        Me.Line113.Tag = ""
+        Me.Line113.Top = 7.375!
+        Me.Line113.Width = 3.75001!
+        Me.Line113.X1 = 4.249979!
+        Me.Line113.X2 = 7.999989!
+        Me.Line113.Y1 = 7.375!
+        Me.Line113.Y2 = 7.375!
+        '
+        'Line114
+        '
+        Me.Line114.Height = 0!
+        Me.Line114.Left = 4.249979!
+        Me.Line114.LineWeight = 0.0!
+        Me.Line114.Name = "Line114"
+        Me.Line114.Tag = ""
+        Me.Line114.Top = 7.625!
+        Me.Line114.Width = 3.75001!
+        Me.Line114.X1 = 4.249979!
+        Me.Line114.X2 = 7.999989!
+        Me.Line114.Y1 = 7.625!
+        Me.Line114.Y2 = 7.625!
+        '
+        'Line115
+        '
+        Me.Line115.Height = 0!
+        Me.Line115.Left = 4.249979!
+        Me.Line115.LineWeight = 0.0!
+        Me.Line115.Name = "Line115"
+        Me.Line115.Tag = ""
+        Me.Line115.Top = 7.875!
+        Me.Line115.Width = 3.75001!
+        Me.Line115.X1 = 4.249979!
+        Me.Line115.X2 = 7.999989!
+        Me.Line115.Y1 = 7.875!
+        Me.Line115.Y2 = 7.875!
+        '
+        'Line116
+        '
+        Me.Line116.Height = 0!
+        Me.Line116.Left = 4.249979!
+        Me.Line116.LineWeight = 0.0!
+        Me.Line116.Name = "Line116"
+        Me.Line116.Tag = ""
+        Me.Line116.Top = 8.125!
+        Me.Line116.Width = 3.75001!
+        Me.Line116.X1 = 4.249979!
+        Me.Line116.X2 = 7.999989!
+        Me.Line116.Y1 = 8.125!
+        Me.Line116.Y2 = 8.125!
+        '
+        'Line117
+        '
+        Me.Line117.Height = 0!
+        Me.Line117.Left = 4.249979!
+        Me.Line117.LineWeight = 0.0!
+        Me.Line117.Name = "Line117"
+        Me.Line117.Tag = ""
+        Me.Line117.Top = 8.375!
+        Me.Line117.Width = 3.75001!
+        Me.Line117.X1 = 4.249979!
+        Me.Line117.X2 = 7.999989!
+        Me.Line117.Y1 = 8.375!
+        Me.Line117.Y2 = 8.375!
+        '
+        'Line118
+        '
+        Me.Line118.Height = 0.25!
+        Me.Line118.Left = 6.874979!
+        Me.Line118.LineWeight = 0.0!
+        Me.Line118.Name = "Line118"
+        Me.Line118.Tag = ""
+        Me.Line118.Top = 8.125!
+        Me.Line118.Width = 0!
+        Me.Line118.X1 = 6.874979!
+        Me.Line118.X2 = 6.874979!
+        Me.Line118.Y1 = 8.125!
+        Me.Line118.Y2 = 8.375!
+        '
+        'Line119
+        '
+        Me.Line119.Height = 0.25!
+        Me.Line119.Left = 6.874979!
+        Me.Line119.LineWeight = 0.0!
+        Me.Line119.Name = "Line119"
+        Me.Line119.Tag = ""
+        Me.Line119.Top = 7.875!
+        Me.Line119.Width = 0!
+        Me.Line119.X1 = 6.874979!
+        Me.Line119.X2 = 6.874979!
+        Me.Line119.Y1 = 7.875!
+        Me.Line119.Y2 = 8.125!
+        '
+        'Label120
+        '
+        Me.Label120.Height = 0.125!
+        Me.Label120.HyperLink = Nothing
+        Me.Label120.Left = 6.916646!
+        Me.Label120.Name = "Label120"
+        Me.Label120.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label120.Tag = ""
+        Me.Label120.Text = "NUMERO DE TELEFONO"
+        Me.Label120.Top = 7.125!
+        Me.Label120.Width = 1.083342!
+        '
+        'Label121
+        '
+        Me.Label121.Height = 0.125!
+        Me.Label121.HyperLink = Nothing
+        Me.Label121.Left = 4.291646!
+        Me.Label121.Name = "Label121"
+        Me.Label121.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label121.Tag = ""
+        Me.Label121.Text = "DIRECCION: CALLE"
+        Me.Label121.Top = 7.375!
+        Me.Label121.Width = 0.9720001!
+        '
+        'Label122
+        '
+        Me.Label122.Height = 0.125!
+        Me.Label122.HyperLink = Nothing
+        Me.Label122.Left = 4.291646!
+        Me.Label122.Name = "Label122"
+        Me.Label122.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label122.Tag = ""
+        Me.Label122.Text = "CIUDAD"
+        Me.Label122.Top = 7.625!
+        Me.Label122.Width = 0.9720001!
+        '
+        'Label123
+        '
+        Me.Label123.Height = 0.125!
+        Me.Label123.HyperLink = Nothing
+        Me.Label123.Left = 6.916646!
+        Me.Label123.Name = "Label123"
+        Me.Label123.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label123.Tag = ""
+        Me.Label123.Text = "ESTADO"
+        Me.Label123.Top = 7.625!
+        Me.Label123.Width = 0.3886668!
+        '
+        'Label124
+        '
+        Me.Label124.Height = 0.125!
+        Me.Label124.HyperLink = Nothing
+        Me.Label124.Left = 7.374982!
+        Me.Label124.Name = "Label124"
+        Me.Label124.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label124.Tag = ""
+        Me.Label124.Text = "CODIGO POSTAL"
+        Me.Label124.Top = 7.625!
+        Me.Label124.Width = 0.6390098!
+        '
+        'Label125
+        '
+        Me.Label125.Height = 0.125!
+        Me.Label125.HyperLink = Nothing
+        Me.Label125.Left = 4.291646!
+        Me.Label125.Name = "Label125"
+        Me.Label125.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label125.Tag = ""
+        Me.Label125.Text = "FIRMA"
+        Me.Label125.Top = 7.875!
+        Me.Label125.Width = 0.9720001!
+        '
+        'Label126
+        '
+        Me.Label126.Height = 0.125!
+        Me.Label126.HyperLink = Nothing
+        Me.Label126.Left = 4.291646!
+        Me.Label126.Name = "Label126"
+        Me.Label126.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label126.Tag = ""
+        Me.Label126.Text = "NOMBRE DE LA PERSONA QUE COMPLETA ESTE FORMULARIO"
+        Me.Label126.Top = 8.125!
+        Me.Label126.Width = 2.513667!
+        '
+        'Label127
+        '
+        Me.Label127.Height = 0.125!
+        Me.Label127.HyperLink = Nothing
+        Me.Label127.Left = 6.916646!
+        Me.Label127.Name = "Label127"
+        Me.Label127.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label127.Tag = ""
+        Me.Label127.Text = "FECHA"
+        Me.Label127.Top = 7.875!
+        Me.Label127.Width = 0.9720001!
+        '
+        'Label128
+        '
+        Me.Label128.Height = 0.125!
+        Me.Label128.HyperLink = Nothing
+        Me.Label128.Left = 6.916646!
+        Me.Label128.Name = "Label128"
+        Me.Label128.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label128.Tag = ""
+        Me.Label128.Text = "NUMERO DE TELEFONO"
+        Me.Label128.Top = 8.125!
+        Me.Label128.Width = 1.097342!
+        '
+        'Label131
+        '
+        Me.Label131.Height = 0.625!
+        Me.Label131.HyperLink = Nothing
+        Me.Label131.Left = 4.416646!
+        Me.Label131.Name = "Label131"
+        Me.Label131.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label131.Tag = ""
+        Me.Label131.Text = resources.GetString("Label131.Text")
+        Me.Label131.Top = 8.416667!
+        Me.Label131.Width = 3.597343!
+        '
+        'Label132
+        '
+        Me.Label132.Height = 0.125!
+        Me.Label132.HyperLink = Nothing
+        Me.Label132.Left = 4.291646!
+        Me.Label132.Name = "Label132"
+        Me.Label132.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label132.Tag = ""
+        Me.Label132.Text = "NOMBRE"
+        Me.Label132.Top = 9.083333!
+        Me.Label132.Width = 0.9720001!
+        '
+        'Line133
+        '
+        Me.Line133.Height = 0!
+        Me.Line133.Left = 4.249979!
+        Me.Line133.LineWeight = 0.0!
+        Me.Line133.Name = "Line133"
+        Me.Line133.Tag = ""
+        Me.Line133.Top = 9.083333!
+        Me.Line133.Width = 3.75001!
+        Me.Line133.X1 = 4.249979!
+        Me.Line133.X2 = 7.999989!
+        Me.Line133.Y1 = 9.083333!
+        Me.Line133.Y2 = 9.083333!
+        '
+        'Line134
+        '
+        Me.Line134.Height = 0.25!
+        Me.Line134.Left = 6.874979!
+        Me.Line134.LineWeight = 0.0!
+        Me.Line134.Name = "Line134"
+        Me.Line134.Tag = ""
+        Me.Line134.Top = 9.083333!
+        Me.Line134.Width = 0!
+        Me.Line134.X1 = 6.874979!
+        Me.Line134.X2 = 6.874979!
+        Me.Line134.Y1 = 9.083333!
+        Me.Line134.Y2 = 9.333333!
+        '
+        'Line135
+        '
+        Me.Line135.Height = 0!
+        Me.Line135.Left = 4.249979!
+        Me.Line135.LineWeight = 0.0!
+        Me.Line135.Name = "Line135"
+        Me.Line135.Tag = ""
+        Me.Line135.Top = 9.333333!
+        Me.Line135.Width = 3.75001!
+        Me.Line135.X1 = 4.249979!
+        Me.Line135.X2 = 7.999989!
+        Me.Line135.Y1 = 9.333333!
+        Me.Line135.Y2 = 9.333333!
+        '
+        'Line136
+        '
+        Me.Line136.Height = 0!
+        Me.Line136.Left = 4.249979!
+        Me.Line136.LineWeight = 0.0!
+        Me.Line136.Name = "Line136"
+        Me.Line136.Tag = ""
+        Me.Line136.Top = 9.583333!
+        Me.Line136.Width = 3.75001!
+        Me.Line136.X1 = 4.249979!
+        Me.Line136.X2 = 7.999989!
+        Me.Line136.Y1 = 9.583333!
+        Me.Line136.Y2 = 9.583333!
+        '
+        'Label137
+        '
+        Me.Label137.Height = 0.125!
+        Me.Label137.HyperLink = Nothing
+        Me.Label137.Left = 6.916646!
+        Me.Label137.Name = "Label137"
+        Me.Label137.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label137.Tag = ""
+        Me.Label137.Text = "NUMERO DE TELEFONO"
+        Me.Label137.Top = 9.083333!
+        Me.Label137.Width = 1.083342!
+        '
+        'Label138
+        '
+        Me.Label138.Height = 0.125!
+        Me.Label138.HyperLink = Nothing
+        Me.Label138.Left = 4.291646!
+        Me.Label138.Name = "Label138"
+        Me.Label138.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label138.Tag = ""
+        Me.Label138.Text = "DIRECCION: CALLE"
+        Me.Label138.Top = 9.333333!
+        Me.Label138.Width = 0.9720001!
+        '
+        'Label139
+        '
+        Me.Label139.Height = 0.125!
+        Me.Label139.HyperLink = Nothing
+        Me.Label139.Left = 4.291646!
+        Me.Label139.Name = "Label139"
+        Me.Label139.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label139.Tag = ""
+        Me.Label139.Text = "CIUDAD"
+        Me.Label139.Top = 9.583333!
+        Me.Label139.Width = 0.9720001!
+        '
+        'Label140
+        '
+        Me.Label140.Height = 0.125!
+        Me.Label140.HyperLink = Nothing
+        Me.Label140.Left = 6.916646!
+        Me.Label140.Name = "Label140"
+        Me.Label140.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label140.Tag = ""
+        Me.Label140.Text = "ESTADO"
+        Me.Label140.Top = 9.583333!
+        Me.Label140.Width = 0.3886668!
+        '
+        'Label141
+        '
+        Me.Label141.Height = 0.125!
+        Me.Label141.HyperLink = Nothing
+        Me.Label141.Left = 7.374982!
+        Me.Label141.Name = "Label141"
+        Me.Label141.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label141.Tag = ""
+        Me.Label141.Text = "CODIGO POSTAL"
+        Me.Label141.Top = 9.583333!
+        Me.Label141.Width = 0.6250098!
+        '
+        'Line142
+        '
+        Me.Line142.Height = 0!
+        Me.Line142.Left = 4.249979!
+        Me.Line142.LineWeight = 0.0!
+        Me.Line142.Name = "Line142"
+        Me.Line142.Tag = ""
+        Me.Line142.Top = 9.833333!
+        Me.Line142.Width = 3.75001!
+        Me.Line142.X1 = 4.249979!
+        Me.Line142.X2 = 7.999989!
+        Me.Line142.Y1 = 9.833333!
+        Me.Line142.Y2 = 9.833333!
+        '
+        'txtHearingAddress1
+        '
+        Me.txtHearingAddress1.CanGrow = False
+        Me.txtHearingAddress1.DataField = "HearingAddress1"
+        Me.txtHearingAddress1.Height = 0.1666667!
+        Me.txtHearingAddress1.Left = 4.499979!
+        Me.txtHearingAddress1.Name = "txtHearingAddress1"
+        Me.txtHearingAddress1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtHearingAddress1.Tag = ""
+        Me.txtHearingAddress1.Text = "HearingAddress1"
+        Me.txtHearingAddress1.Top = 1.0!
+        Me.txtHearingAddress1.Width = 3.51401!
+        '
+        'txtHearingAddress2
+        '
+        Me.txtHearingAddress2.CanGrow = False
+        Me.txtHearingAddress2.DataField = "HearingAddress2"
+        Me.txtHearingAddress2.Height = 0.1666667!
+        Me.txtHearingAddress2.Left = 4.499979!
+        Me.txtHearingAddress2.Name = "txtHearingAddress2"
+        Me.txtHearingAddress2.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtHearingAddress2.Tag = ""
+        Me.txtHearingAddress2.Text = "HearingAddress2"
+        Me.txtHearingAddress2.Top = 1.166667!
+        Me.txtHearingAddress2.Width = 3.50001!
+        '
+        'txtHearingCityStateZipCode
+        '
+        Me.txtHearingCityStateZipCode.CanGrow = False
+        Me.txtHearingCityStateZipCode.DataField = "HearingCityStateZipCode"
+        Me.txtHearingCityStateZipCode.Height = 0.1666667!
+        Me.txtHearingCityStateZipCode.Left = 4.499979!
+        Me.txtHearingCityStateZipCode.Name = "txtHearingCityStateZipCode"
+        Me.txtHearingCityStateZipCode.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtHearingCityStateZipCode.Tag = ""
+        Me.txtHearingCityStateZipCode.Text = "=FixCityStateZip([HearingCity],[HearingState],[HearingZipCode])"
+        Me.txtHearingCityStateZipCode.Top = 1.333333!
+        Me.txtHearingCityStateZipCode.Width = 3.50001!
+        '
+        'txtLocalLegalAidAddress1
+        '
+        Me.txtLocalLegalAidAddress1.CanGrow = False
+        Me.txtLocalLegalAidAddress1.DataField = "LocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Height = 0.1666667!
+        Me.txtLocalLegalAidAddress1.Left = 4.499979!
+        Me.txtLocalLegalAidAddress1.Name = "txtLocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtLocalLegalAidAddress1.Tag = ""
+        Me.txtLocalLegalAidAddress1.Text = "LocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Top = 3.0!
+        Me.txtLocalLegalAidAddress1.Width = 3.51401!
+        '
+        'txtLocalLegalAidAddress
+        '
+        Me.txtLocalLegalAidAddress.CanGrow = False
+        Me.txtLocalLegalAidAddress.DataField = "LocalLegalAidAddress2"
+        Me.txtLocalLegalAidAddress.Height = 0.1666667!
+        Me.txtLocalLegalAidAddress.Left = 4.499979!
+        Me.txtLocalLegalAidAddress.Name = "txtLocalLegalAidAddress"
+        Me.txtLocalLegalAidAddress.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtLocalLegalAidAddress.Tag = ""
+        Me.txtLocalLegalAidAddress.Text = "LocalLegalAidAddress2"
+        Me.txtLocalLegalAidAddress.Top = 3.166667!
+        Me.txtLocalLegalAidAddress.Width = 3.50001!
+        '
+        'txtLocalLegalAidCityStateZipCode
+        '
+        Me.txtLocalLegalAidCityStateZipCode.CanGrow = False
+        Me.txtLocalLegalAidCityStateZipCode.DataField = "LocalLegalAidCityStateZipCode"
+        Me.txtLocalLegalAidCityStateZipCode.Height = 0.1666667!
+        Me.txtLocalLegalAidCityStateZipCode.Left = 4.499979!
+        Me.txtLocalLegalAidCityStateZipCode.Name = "txtLocalLegalAidCityStateZipCode"
+        Me.txtLocalLegalAidCityStateZipCode.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+            "t-align: left"
+        Me.txtLocalLegalAidCityStateZipCode.Tag = ""
+        Me.txtLocalLegalAidCityStateZipCode.Text = "=FixCityStateZip([LocalLegalAidCity],[LocalLegalAidState],[LocalLegalAidZipCode])"
+        Me.txtLocalLegalAidCityStateZipCode.Top = 3.333333!
+        Me.txtLocalLegalAidCityStateZipCode.Width = 3.50001!
+        '
+        'Label314
+        '
+        Me.Label314.Height = 0.125!
+        Me.Label314.HyperLink = Nothing
+        Me.Label314.Left = 0.0!
+        Me.Label314.Name = "Label314"
+        Me.Label314.Style = "color: Black; font-size: 6pt; font-weight: bold; text-align: left"
+        Me.Label314.Tag = ""
+        Me.Label314.Text = "NA BACK 9"
+        Me.Label314.Top = 10.04167!
+        Me.Label314.Width = 0.4720001!
+        '
+        'Label40
+        '
+        Me.Label40.Height = 0.125!
+        Me.Label40.HyperLink = Nothing
+        Me.Label40.Left = 0.5000008!
+        Me.Label40.Name = "Label40"
+        Me.Label40.Style = "color: Black; font-size: 6pt; font-weight: normal; text-align: left"
+        Me.Label40.Tag = ""
+        Me.Label40.Text = "(REPLACES NA BACK 8 AND EP 5) REQUIRED FORM - NO SUBSTITUTE PERMITTED"
+        Me.Label40.Top = 10.04167!
+        Me.Label40.Width = 3.597!
+        '
+        'Label44
+        '
+        Me.Label44.Height = 0.1666667!
+        Me.Label44.HyperLink = Nothing
+        Me.Label44.Left = 0.0!
+        Me.Label44.Name = "Label44"
+        Me.Label44.Style = "color: Black; font-size: 8pt; font-style: italic; font-weight: bold; text-align: " &
+            "left; text-decoration: underline"
+        Me.Label44.Tag = ""
+        Me.Label44.Text = "(Welfare to Work):"
+        Me.Label44.Top = 4.25!
+        Me.Label44.Width = 4.138668!
+        '
+        'Label46
+        '
+        Me.Label46.Height = 0.2083333!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 4.249979!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label46.Tag = ""
+        Me.Label46.Text = "*TDD: aparato de telecomunicaciones para las personas sordas"
+        Me.Label46.Top = 9.958333!
+        Me.Label46.Width = 3.764009!
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Height = 0.1667!
+        Me.CheckBox1.Left = 0.04170007!
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Style = ""
+        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Top = 3.63!
+        Me.CheckBox1.Width = 0.1526001!
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.Height = 0.1667!
+        Me.CheckBox2.Left = 1.28!
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Style = ""
+        Me.CheckBox2.Text = "CheckBox1"
+        Me.CheckBox2.Top = 3.63!
+        Me.CheckBox2.Width = 0.1526001!
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.Height = 0.1667!
+        Me.CheckBox3.Left = 2.862!
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Style = ""
+        Me.CheckBox3.Text = "CheckBox1"
+        Me.CheckBox3.Top = 3.625!
+        Me.CheckBox3.Width = 0.1526001!
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.Height = 0.1667!
+        Me.CheckBox4.Left = 5.72998!
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Style = ""
+        Me.CheckBox4.Text = "CheckBox1"
+        Me.CheckBox4.Top = 4.58!
+        Me.CheckBox4.Width = 0.1526001!
+        '
+        'CheckBox5
+        '
+        Me.CheckBox5.Height = 0.1667!
+        Me.CheckBox5.Left = 4.22998!
+        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Style = ""
+        Me.CheckBox5.Text = "CheckBox1"
+        Me.CheckBox5.Top = 4.583001!
+        Me.CheckBox5.Width = 0.1526001!
+        '
+        'CheckBox6
+        '
+        Me.CheckBox6.Height = 0.1667!
+        Me.CheckBox6.Left = 7.269983!
+        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Style = ""
+        Me.CheckBox6.Text = "CheckBox1"
+        Me.CheckBox6.Top = 4.578!
+        Me.CheckBox6.Width = 0.1526001!
+        '
+        'CheckBox7
+        '
+        Me.CheckBox7.Height = 0.1667!
+        Me.CheckBox7.Left = 4.22998!
+        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Style = ""
+        Me.CheckBox7.Text = "CheckBox1"
+        Me.CheckBox7.Top = 4.79!
+        Me.CheckBox7.Width = 0.1526001!
+        '
+        'CheckBox8
+        '
+        Me.CheckBox8.Height = 0.1667!
+        Me.CheckBox8.Left = 4.22998!
+        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Style = ""
+        Me.CheckBox8.Text = "CheckBox1"
+        Me.CheckBox8.Top = 6.23!
+        Me.CheckBox8.Width = 0.1526001!
+        '
+        'CheckBox9
+        '
+        Me.CheckBox9.Height = 0.1667!
+        Me.CheckBox9.Left = 4.22998!
+        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Style = ""
+        Me.CheckBox9.Text = "CheckBox1"
+        Me.CheckBox9.Top = 6.043!
+        Me.CheckBox9.Width = 0.1526001!
+        '
+        'CheckBox10
+        '
+        Me.CheckBox10.Height = 0.1667!
+        Me.CheckBox10.Left = 4.22998!
+        Me.CheckBox10.Name = "CheckBox10"
+        Me.CheckBox10.Style = ""
+        Me.CheckBox10.Text = "CheckBox1"
+        Me.CheckBox10.Top = 8.41!
+        Me.CheckBox10.Width = 0.1526001!
+        '
+        'GroupHeader2
+        '
+        Me.GroupHeader2.Height = 0.0!
+        Me.GroupHeader2.Name = "GroupHeader2"
+        '
+        'GroupFooter2
+        '
+        Me.GroupFooter2.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label47, Me.TextBox1, Me.Line2, Me.Line1})
+        Me.GroupFooter2.Height = 0.29!
+        Me.GroupFooter2.Name = "GroupFooter2"
+        '
+        'Label47
+        '
+        Me.Label47.Height = 0.2083!
+        Me.Label47.HyperLink = Nothing
+        Me.Label47.Left = 0.167!
+        Me.Label47.Name = "Label47"
+        Me.Label47.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+            "text-align: left"
+        Me.Label47.Tag = ""
+        Me.Label47.Text = "ST1-10"
+        Me.Label47.Top = 0.06!
+        Me.Label47.Width = 0.6667!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Height = 0.2083!
+        Me.TextBox1.Left = 5.833001!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: 1" &
+    "0pt; font-weight: normal; text-align: right"
+        Me.TextBox1.Tag = ""
+        Me.TextBox1.Text = "1/14/1999"
+        Me.TextBox1.Top = 0.05414999!
+        Me.TextBox1.Width = 2.125!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 0.0!
+        Me.Line2.LineWeight = 0.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Tag = ""
+        Me.Line2.Top = 0.0!
+        Me.Line2.Width = 8.0!
+        Me.Line2.X1 = 0.0!
+        Me.Line2.X2 = 8.0!
+        Me.Line2.Y1 = 0.0!
+        Me.Line2.Y2 = 0.0!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.0!
+        Me.Line1.Left = 0.0!
+        Me.Line1.LineWeight = 0.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Tag = ""
+        Me.Line1.Top = 0.04!
+        Me.Line1.Width = 8.0!
+        Me.Line1.X1 = 0.0!
+        Me.Line1.X2 = 8.0!
+        Me.Line1.Y1 = 0.04!
+        Me.Line1.Y2 = 0.04!
+        '
+        'FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST110
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportDesigner\Documents\CAREReport" &
+    "2000(5.18).mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptFamilyNOA_ELRATIA_ST110]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Bottom = 0.4!
+        Me.PageSettings.Margins.Left = 0.25!
+        Me.PageSettings.Margins.Right = 0.25!
+        Me.PageSettings.Margins.Top = 0.4!
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 8.0!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.PageHeader1)
+        Me.Sections.Add(Me.GroupHeader1)
+        Me.Sections.Add(Me.GroupHeader2)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.GroupFooter2)
+        Me.Sections.Add(Me.GroupFooter1)
+        Me.Sections.Add(Me.PageFooter1)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: norma" &
+            "l; font-size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: ita" &
+            "lic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.txtAgencyCityStateZip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgency, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPrimaryParentName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNOADate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label244, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label247, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text281, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text282, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text283, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Comments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label109, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label311, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label313, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label66, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label73, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label74, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label75, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label76, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label78, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label79, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label82, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label85, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label87, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label89, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label91, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label93, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label102, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label104, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label105, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label110, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label120, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label121, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label123, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label124, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label126, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label127, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label128, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label131, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label132, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label137, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label138, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label139, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label140, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label141, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingAddress2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingCityStateZipCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidCityStateZipCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label314, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label47, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+End Class

@@ -1,0 +1,5 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST111
+
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

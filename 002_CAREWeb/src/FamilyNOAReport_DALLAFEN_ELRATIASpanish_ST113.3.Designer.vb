@@ -1,0 +1,3351 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST113
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST113))
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.Label275 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtEffectiveDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyCityStateZip = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyPhone = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgency = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtSpecialist = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFamilyID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPrimaryParentName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtNOADate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label281 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label287 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label296 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label289 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label294 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line5 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line7 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line9 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line11 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line13 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line15 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label16 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line17 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label22 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label34 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label43 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label51 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line53 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label244 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label279 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label283 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label291 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label293 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line298 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtOtherDescription = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label301 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label302 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label303 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtForwardedDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label304 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtForwardedAgency = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAgencyPhoneNumber = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label305 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label306 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtOverAgeLimitChildName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtOverAgeLimitChildAge = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label308 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtNoInformationDescription = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtCounty = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line322 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line323 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line324 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line325 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line326 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line327 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label25 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line265 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line266 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line267 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line268 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line269 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line270 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line271 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line272 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Text281 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text282 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text283 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Comments = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.CheckBox11 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox12 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox16 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox17 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox18 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox15 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox14 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox13 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox19 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.GroupHeader1 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label55 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label48 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label45 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label109 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label50 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Box11 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label19 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label27 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label29 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label30 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label31 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label32 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label33 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label311 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label35 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label36 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label37 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label38 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label23 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label41 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label24 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label26 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label313 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label49 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label52 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label59 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label60 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label61 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label62 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label63 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label66 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label67 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label68 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label69 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label72 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label73 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label74 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label75 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label76 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label78 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label79 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label82 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line83 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label85 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label87 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label89 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label91 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line92 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label93 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line94 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line95 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line96 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line97 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line98 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label102 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label104 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label105 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line106 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line107 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label110 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line111 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line112 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line113 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line114 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line115 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line116 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line117 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line118 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line119 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label120 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label121 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label122 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label123 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label124 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label125 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label126 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label127 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label128 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label131 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label132 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line133 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line134 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line135 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line136 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label137 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label138 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label139 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label140 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label141 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line142 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtHearingAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtHearingAddress2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtHearingCityStateZipCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidAddress1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtLocalLegalAidCityStateZipCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label314 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label28 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label39 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label40 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.CheckBox1 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox2 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox3 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox4 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox5 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox6 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox7 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox8 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox9 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.CheckBox10 = New GrapeCity.ActiveReports.SectionReportModel.CheckBox()
+        Me.GroupHeader2 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.Label268 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label269 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.GroupFooter2 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label46 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Text48 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        CType(Me.Label275, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyCityStateZip, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgency, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPrimaryParentName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtNOADate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label281, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label287, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label296, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label289, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label294, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label244, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label279, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label283, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label291, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label293, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtOtherDescription, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label301, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label302, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label303, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtForwardedDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label304, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtForwardedAgency, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAgencyPhoneNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label305, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label306, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtOverAgeLimitChildName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtOverAgeLimitChildAge, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label308, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtNoInformationDescription, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCounty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text281, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text282, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text283, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Comments, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label109, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label311, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label313, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label66, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label73, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label74, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label75, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label76, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label78, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label79, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label82, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label85, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label87, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label89, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label91, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label93, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label102, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label104, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label105, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label110, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label120, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label121, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label123, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label124, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label126, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label127, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label128, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label131, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label132, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label137, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label138, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label139, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label140, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label141, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingAddress2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtHearingCityStateZipCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidAddress1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLocalLegalAidCityStateZipCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label314, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CheckBox10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label268, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label269, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail1
+        '
+        Me.Detail1.BackColor = System.Drawing.Color.White
+        Me.Detail1.CanGrow = False
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label275, Me.txtEffectiveDate, Me.txtAgencyCityStateZip, Me.txtAgencyAddress, Me.txtAgencyPhone, Me.txtAgency, Me.txtSpecialist, Me.txtFamilyID, Me.txtPrimaryParentName, Me.txtNOADate, Me.Label281, Me.Label287, Me.Label296, Me.Label289, Me.Label294, Me.Label2, Me.Line3, Me.Label4, Me.Line5, Me.Label6, Me.Line7, Me.Label8, Me.Line9, Me.Label10, Me.Line11, Me.Label12, Me.Line13, Me.Label14, Me.Line15, Me.Label16, Me.Line17, Me.Label21, Me.Label22, Me.Label34, Me.Label43, Me.Label51, Me.Line53, Me.Label244, Me.Label279, Me.Label283, Me.Label291, Me.Label293, Me.Line298, Me.txtOtherDescription, Me.Label301, Me.Label302, Me.Label303, Me.txtForwardedDate, Me.Label304, Me.txtForwardedAgency, Me.txtAgencyPhoneNumber, Me.Label305, Me.Label306, Me.txtOverAgeLimitChildName, Me.txtOverAgeLimitChildAge, Me.Label308, Me.txtNoInformationDescription, Me.txtCounty, Me.Line322, Me.Line323, Me.Line324, Me.Line325, Me.Line326, Me.Line327, Me.Label25, Me.Line265, Me.Line266, Me.Line267, Me.Line268, Me.Line269, Me.Line270, Me.Line271, Me.Line272, Me.Text281, Me.Text282, Me.Text283, Me.Comments, Me.CheckBox11, Me.CheckBox12, Me.CheckBox16, Me.CheckBox17, Me.CheckBox18, Me.CheckBox15, Me.CheckBox14, Me.CheckBox13, Me.CheckBox19})
+        Me.Detail1.Height = 9.5!
+        Me.Detail1.KeepTogether = True
+        Me.Detail1.Name = "Detail1"
+        '
+        'Label275
+        '
+        Me.Label275.Height = 0.7395833!
+        Me.Label275.HyperLink = Nothing
+        Me.Label275.Left = 0.05208333!
+        Me.Label275.Name = "Label275"
+        Me.Label275.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label275.Tag = ""
+        Me.Label275.Text = resources.GetString("Label275.Text")
+        Me.Label275.Top = 4.364583!
+        Me.Label275.Width = 3.75!
+        '
+        'txtEffectiveDate
+        '
+        Me.txtEffectiveDate.DataField = "EffectiveDate"
+        Me.txtEffectiveDate.Height = 0.1458333!
+        Me.txtEffectiveDate.Left = 1.020833!
+        Me.txtEffectiveDate.Name = "txtEffectiveDate"
+        Me.txtEffectiveDate.OutputFormat = resources.GetString("txtEffectiveDate.OutputFormat")
+        Me.txtEffectiveDate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: center; ddo-char-set: 1"
+        Me.txtEffectiveDate.Tag = ""
+        Me.txtEffectiveDate.Text = "EffectiveDate"
+        Me.txtEffectiveDate.Top = 3.645833!
+        Me.txtEffectiveDate.Width = 1.0!
+        '
+        'txtAgencyCityStateZip
+        '
+        Me.txtAgencyCityStateZip.DataField = "AgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Height = 0.1458333!
+        Me.txtAgencyCityStateZip.Left = 5.302083!
+        Me.txtAgencyCityStateZip.Name = "txtAgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyCityStateZip.Tag = ""
+        Me.txtAgencyCityStateZip.Text = "AgencyCityStateZip"
+        Me.txtAgencyCityStateZip.Top = 1.75!
+        Me.txtAgencyCityStateZip.Width = 2.114583!
+        '
+        'txtAgencyAddress
+        '
+        Me.txtAgencyAddress.DataField = "AgencyStreetAddress"
+        Me.txtAgencyAddress.Height = 0.1458333!
+        Me.txtAgencyAddress.Left = 5.302083!
+        Me.txtAgencyAddress.Name = "txtAgencyAddress"
+        Me.txtAgencyAddress.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyAddress.Tag = ""
+        Me.txtAgencyAddress.Text = "AgencyStreetAddress"
+        Me.txtAgencyAddress.Top = 1.541667!
+        Me.txtAgencyAddress.Width = 2.114583!
+        '
+        'txtAgencyPhone
+        '
+        Me.txtAgencyPhone.DataField = "AgencyPhone"
+        Me.txtAgencyPhone.Height = 0.1458333!
+        Me.txtAgencyPhone.Left = 5.302083!
+        Me.txtAgencyPhone.Name = "txtAgencyPhone"
+        Me.txtAgencyPhone.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyPhone.Tag = ""
+        Me.txtAgencyPhone.Text = "=FormatField([AgencyPhone],""PhoneNumber"")"
+        Me.txtAgencyPhone.Top = 1.302083!
+        Me.txtAgencyPhone.Width = 2.114583!
+        '
+        'txtAgency
+        '
+        Me.txtAgency.DataField = "AgencyName"
+        Me.txtAgency.Height = 0.1458333!
+        Me.txtAgency.Left = 5.302083!
+        Me.txtAgency.Name = "txtAgency"
+        Me.txtAgency.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtAgency.Tag = ""
+        Me.txtAgency.Text = "AgencyName"
+        Me.txtAgency.Top = 1.09375!
+        Me.txtAgency.Width = 2.114583!
+        '
+        'txtSpecialist
+        '
+        Me.txtSpecialist.DataField = "SpecialistName"
+        Me.txtSpecialist.Height = 0.1458333!
+        Me.txtSpecialist.Left = 5.302083!
+        Me.txtSpecialist.Name = "txtSpecialist"
+        Me.txtSpecialist.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtSpecialist.Tag = ""
+        Me.txtSpecialist.Text = "SpecialistName"
+        Me.txtSpecialist.Top = 0.6770833!
+        Me.txtSpecialist.Width = 2.114583!
+        '
+        'txtFamilyID
+        '
+        Me.txtFamilyID.DataField = "CaseNumber"
+        Me.txtFamilyID.Height = 0.1458333!
+        Me.txtFamilyID.Left = 5.302083!
+        Me.txtFamilyID.Name = "txtFamilyID"
+        Me.txtFamilyID.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtFamilyID.Tag = ""
+        Me.txtFamilyID.Text = "CaseNumber"
+        Me.txtFamilyID.Top = 0.46875!
+        Me.txtFamilyID.Width = 2.114583!
+        '
+        'txtPrimaryParentName
+        '
+        Me.txtPrimaryParentName.DataField = "FamilyName"
+        Me.txtPrimaryParentName.Height = 0.1458333!
+        Me.txtPrimaryParentName.Left = 5.302083!
+        Me.txtPrimaryParentName.Name = "txtPrimaryParentName"
+        Me.txtPrimaryParentName.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtPrimaryParentName.Tag = ""
+        Me.txtPrimaryParentName.Text = "FamilyName"
+        Me.txtPrimaryParentName.Top = 0.2604167!
+        Me.txtPrimaryParentName.Width = 2.114583!
+        '
+        'txtNOADate
+        '
+        Me.txtNOADate.DataField = "NOADate"
+        Me.txtNOADate.Height = 0.1458333!
+        Me.txtNOADate.Left = 5.302083!
+        Me.txtNOADate.Name = "txtNOADate"
+        Me.txtNOADate.OutputFormat = resources.GetString("txtNOADate.OutputFormat")
+        Me.txtNOADate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
+    "t-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.txtNOADate.Tag = ""
+        Me.txtNOADate.Text = "NOADate"
+        Me.txtNOADate.Top = 0.05208333!
+        Me.txtNOADate.Width = 2.114583!
+        '
+        'Label281
+        '
+        Me.Label281.Height = 0.1666667!
+        Me.Label281.HyperLink = Nothing
+        Me.Label281.Left = 0.05208333!
+        Me.Label281.Name = "Label281"
+        Me.Label281.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left"
+        Me.Label281.Tag = ""
+        Me.Label281.Text = "      Ud. no presentó la siguiente información que le fue solicitada: "
+        Me.Label281.Top = 6.270833!
+        Me.Label281.Width = 3.75!
+        '
+        'Label287
+        '
+        Me.Label287.Height = 0.1666667!
+        Me.Label287.HyperLink = Nothing
+        Me.Label287.Left = 0.05208333!
+        Me.Label287.Name = "Label287"
+        Me.Label287.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left"
+        Me.Label287.Tag = ""
+        Me.Label287.Text = "       Su niño"
+        Me.Label287.Top = 7.197917!
+        Me.Label287.Width = 0.6041667!
+        '
+        'Label296
+        '
+        Me.Label296.Height = 0.1666667!
+        Me.Label296.HyperLink = Nothing
+        Me.Label296.Left = 0.05208333!
+        Me.Label296.Name = "Label296"
+        Me.Label296.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left"
+        Me.Label296.Tag = ""
+        Me.Label296.Text = "       Ud. nos ha pedido que se suspendan los pago a su Proveedor."
+        Me.Label296.Top = 6.989583!
+        Me.Label296.Width = 3.75!
+        '
+        'Label289
+        '
+        Me.Label289.Height = 0.1666667!
+        Me.Label289.HyperLink = Nothing
+        Me.Label289.Left = 0.05208333!
+        Me.Label289.Name = "Label289"
+        Me.Label289.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label289.Tag = ""
+        Me.Label289.Text = "       Ud. ha solocitado Servicios de Cuidado Infantil a través de otra "
+        Me.Label289.Top = 7.697917!
+        Me.Label289.Width = 3.604167!
+        '
+        'Label294
+        '
+        Me.Label294.Height = 0.75!
+        Me.Label294.HyperLink = Nothing
+        Me.Label294.Left = 0.05208333!
+        Me.Label294.Name = "Label294"
+        Me.Label294.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label294.Tag = ""
+        Me.Label294.Text = resources.GetString("Label294.Text")
+        Me.Label294.Top = 5.145833!
+        Me.Label294.Width = 3.75!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1666667!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 4.0!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label2.Tag = ""
+        Me.Label2.Text = "Fecha:"
+        Me.Label2.Top = 0.08333334!
+        Me.Label2.Width = 0.75!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0.0!
+        Me.Line3.Left = 5.260417!
+        Me.Line3.LineWeight = 0.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Tag = ""
+        Me.Line3.Top = 0.2083333!
+        Me.Line3.Width = 2.197916!
+        Me.Line3.X1 = 5.260417!
+        Me.Line3.X2 = 7.458333!
+        Me.Line3.Y1 = 0.2083333!
+        Me.Line3.Y2 = 0.2083333!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1666667!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 4.0!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label4.Tag = ""
+        Me.Label4.Text = "Nombre del Caso:"
+        Me.Label4.Top = 0.2916667!
+        Me.Label4.Width = 0.8645833!
+        '
+        'Line5
+        '
+        Me.Line5.Height = 0.0!
+        Me.Line5.Left = 5.260417!
+        Me.Line5.LineWeight = 0.0!
+        Me.Line5.Name = "Line5"
+        Me.Line5.Tag = ""
+        Me.Line5.Top = 0.4166667!
+        Me.Line5.Width = 2.197916!
+        Me.Line5.X1 = 5.260417!
+        Me.Line5.X2 = 7.458333!
+        Me.Line5.Y1 = 0.4166667!
+        Me.Line5.Y2 = 0.4166667!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1666667!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 4.0!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label6.Tag = ""
+        Me.Label6.Text = "Número del Caso:"
+        Me.Label6.Top = 0.5!
+        Me.Label6.Width = 0.8645833!
+        '
+        'Line7
+        '
+        Me.Line7.Height = 0.0!
+        Me.Line7.Left = 5.260417!
+        Me.Line7.LineWeight = 0.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Tag = ""
+        Me.Line7.Top = 0.625!
+        Me.Line7.Width = 2.197916!
+        Me.Line7.X1 = 5.260417!
+        Me.Line7.X2 = 7.458333!
+        Me.Line7.Y1 = 0.625!
+        Me.Line7.Y2 = 0.625!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1666667!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 4.0!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "Nombre del Representante:"
+        Me.Label8.Top = 0.7083333!
+        Me.Label8.Width = 1.28125!
+        '
+        'Line9
+        '
+        Me.Line9.Height = 0.0!
+        Me.Line9.Left = 5.260417!
+        Me.Line9.LineWeight = 0.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Tag = ""
+        Me.Line9.Top = 0.8333333!
+        Me.Line9.Width = 2.197916!
+        Me.Line9.X1 = 5.260417!
+        Me.Line9.X2 = 7.458333!
+        Me.Line9.Y1 = 0.8333333!
+        Me.Line9.Y2 = 0.8333333!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.1666667!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 4.0!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label10.Tag = ""
+        Me.Label10.Text = "Firma del Representante:"
+        Me.Label10.Top = 0.9166667!
+        Me.Label10.Width = 1.177083!
+        '
+        'Line11
+        '
+        Me.Line11.Height = 0.0!
+        Me.Line11.Left = 5.259722!
+        Me.Line11.LineWeight = 0.0!
+        Me.Line11.Name = "Line11"
+        Me.Line11.Tag = ""
+        Me.Line11.Top = 1.041667!
+        Me.Line11.Width = 2.197917!
+        Me.Line11.X1 = 5.259722!
+        Me.Line11.X2 = 7.457639!
+        Me.Line11.Y1 = 1.041667!
+        Me.Line11.Y2 = 1.041667!
+        '
+        'Label12
+        '
+        Me.Label12.Height = 0.1666667!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 4.0!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label12.Tag = ""
+        Me.Label12.Text = "Agencia:"
+        Me.Label12.Top = 1.125!
+        Me.Label12.Width = 0.75!
+        '
+        'Line13
+        '
+        Me.Line13.Height = 0.0!
+        Me.Line13.Left = 5.259722!
+        Me.Line13.LineWeight = 0.0!
+        Me.Line13.Name = "Line13"
+        Me.Line13.Tag = ""
+        Me.Line13.Top = 1.25!
+        Me.Line13.Width = 2.197917!
+        Me.Line13.X1 = 5.259722!
+        Me.Line13.X2 = 7.457639!
+        Me.Line13.Y1 = 1.25!
+        Me.Line13.Y2 = 1.25!
+        '
+        'Label14
+        '
+        Me.Label14.Height = 0.1666667!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 4.0!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label14.Tag = ""
+        Me.Label14.Text = "Teléfono:"
+        Me.Label14.Top = 1.333333!
+        Me.Label14.Width = 0.75!
+        '
+        'Line15
+        '
+        Me.Line15.Height = 0.0!
+        Me.Line15.Left = 5.259722!
+        Me.Line15.LineWeight = 0.0!
+        Me.Line15.Name = "Line15"
+        Me.Line15.Tag = ""
+        Me.Line15.Top = 1.458333!
+        Me.Line15.Width = 2.197917!
+        Me.Line15.X1 = 5.259722!
+        Me.Line15.X2 = 7.457639!
+        Me.Line15.Y1 = 1.458333!
+        Me.Line15.Y2 = 1.458333!
+        '
+        'Label16
+        '
+        Me.Label16.Height = 0.1666667!
+        Me.Label16.HyperLink = Nothing
+        Me.Label16.Left = 4.0!
+        Me.Label16.Name = "Label16"
+        Me.Label16.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label16.Tag = ""
+        Me.Label16.Text = "Dirección:"
+        Me.Label16.Top = 1.541667!
+        Me.Label16.Width = 0.75!
+        '
+        'Line17
+        '
+        Me.Line17.Height = 0.0!
+        Me.Line17.Left = 5.259722!
+        Me.Line17.LineWeight = 0.0!
+        Me.Line17.Name = "Line17"
+        Me.Line17.Tag = ""
+        Me.Line17.Top = 1.697917!
+        Me.Line17.Width = 2.197917!
+        Me.Line17.X1 = 5.259722!
+        Me.Line17.X2 = 7.457639!
+        Me.Line17.Y1 = 1.697917!
+        Me.Line17.Y2 = 1.697917!
+        '
+        'Label21
+        '
+        Me.Label21.Height = 0.6770833!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 4.0!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label21.Tag = ""
+        Me.Label21.Text = "Tiene Preguntas?  Llame al representante de la Agencia que se menciona arriba.  U" &
+    "sted también puede llamar si piensa que esta notificación está equivocada o cont" &
+    "iene algo equivacado."
+        Me.Label21.Top = 2.166667!
+        Me.Label21.Width = 3.40625!
+        '
+        'Label22
+        '
+        Me.Label22.Height = 0.5208333!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 4.0!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label22.Tag = ""
+        Me.Label22.Text = "Audencia con el Estado:  Si usted piensa que esta notificación está equivocada o n" &
+    "o es justa, Usted puede pedir una audencia.  El reverso de esta página le dirá có" &
+    "mo."
+        Me.Label22.Top = 2.958333!
+        Me.Label22.Width = 3.46875!
+        '
+        'Label34
+        '
+        Me.Label34.Height = 0.1875!
+        Me.Label34.HyperLink = Nothing
+        Me.Label34.Left = 0.05208333!
+        Me.Label34.Name = "Label34"
+        Me.Label34.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label34.Tag = ""
+        Me.Label34.Text = "A partir de hoy,  ______________ "
+        Me.Label34.Top = 3.635417!
+        Me.Label34.Width = 3.75!
+        '
+        'Label43
+        '
+        Me.Label43.Height = 0.59375!
+        Me.Label43.HyperLink = Nothing
+        Me.Label43.Left = 0.05208333!
+        Me.Label43.Name = "Label43"
+        Me.Label43.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label43.Tag = ""
+        Me.Label43.Text = resources.GetString("Label43.Text")
+        Me.Label43.Top = 8.90625!
+        Me.Label43.Width = 3.6875!
+        '
+        'Label51
+        '
+        Me.Label51.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label51.Height = 0.40625!
+        Me.Label51.HyperLink = Nothing
+        Me.Label51.Left = 0.04166667!
+        Me.Label51.Name = "Label51"
+        Me.Label51.Style = "background-color: Silver; color: Black; font-family: Times New Roman; font-size: " &
+    "12pt; font-weight: bold; text-align: center"
+        Me.Label51.Tag = ""
+        Me.Label51.Text = "TERMINACIÓN DE SERVICIOS DE CUIDADO INFANTIL"
+        Me.Label51.Top = 3.125!
+        Me.Label51.Width = 3.760417!
+        '
+        'Line53
+        '
+        Me.Line53.Height = 6.375!
+        Me.Line53.Left = 3.833333!
+        Me.Line53.LineWeight = 5.0!
+        Me.Line53.Name = "Line53"
+        Me.Line53.Tag = ""
+        Me.Line53.Top = 3.125!
+        Me.Line53.Width = 0.0!
+        Me.Line53.X1 = 3.833333!
+        Me.Line53.X2 = 3.833333!
+        Me.Line53.Y1 = 3.125!
+        Me.Line53.Y2 = 9.5!
+        '
+        'Label244
+        '
+        Me.Label244.Height = 0.2083333!
+        Me.Label244.HyperLink = Nothing
+        Me.Label244.Left = 0.05208333!
+        Me.Label244.Name = "Label244"
+        Me.Label244.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label244.Tag = ""
+        Me.Label244.Text = "HE AQUÍ LA(S) RAZON(ES):"
+        Me.Label244.Top = 4.072917!
+        Me.Label244.Width = 3.75!
+        '
+        'Label279
+        '
+        Me.Label279.Height = 0.2916667!
+        Me.Label279.HyperLink = Nothing
+        Me.Label279.Left = 0.05208333!
+        Me.Label279.Name = "Label279"
+        Me.Label279.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label279.Tag = ""
+        Me.Label279.Text = "       Sus actividades de CalWORKs han terminado y Ud. ya no es elegible para Servic" &
+    "ios de Cuidado Infantil en estos momentos."
+        Me.Label279.Top = 5.9375!
+        Me.Label279.Width = 3.625!
+        '
+        'Label283
+        '
+        Me.Label283.Height = 0.1666667!
+        Me.Label283.HyperLink = Nothing
+        Me.Label283.Left = 0.05208333!
+        Me.Label283.Name = "Label283"
+        Me.Label283.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left"
+        Me.Label283.Tag = ""
+        Me.Label283.Text = "       Ud. no vive en el Condado de"
+        Me.Label283.Top = 6.78125!
+        Me.Label283.Width = 1.666667!
+        '
+        'Label291
+        '
+        Me.Label291.Height = 0.1666667!
+        Me.Label291.HyperLink = Nothing
+        Me.Label291.Left = 0.05208333!
+        Me.Label291.Name = "Label291"
+        Me.Label291.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label291.Tag = ""
+        Me.Label291.Text = "       Otro: "
+        Me.Label291.Top = 8.40625!
+        Me.Label291.Width = 3.75!
+        '
+        'Label293
+        '
+        Me.Label293.Height = 0.2083333!
+        Me.Label293.HyperLink = Nothing
+        Me.Label293.Left = 0.05208333!
+        Me.Label293.Name = "Label293"
+        Me.Label293.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label293.Tag = ""
+        Me.Label293.Text = "estamos terminando sus Servicios de Cuidado Infantil."
+        Me.Label293.Top = 3.822917!
+        Me.Label293.Width = 3.416667!
+        '
+        'Line298
+        '
+        Me.Line298.Height = 0.0!
+        Me.Line298.Left = 5.259722!
+        Me.Line298.LineWeight = 0.0!
+        Me.Line298.Name = "Line298"
+        Me.Line298.Tag = ""
+        Me.Line298.Top = 1.916667!
+        Me.Line298.Width = 2.197917!
+        Me.Line298.X1 = 5.259722!
+        Me.Line298.X2 = 7.457639!
+        Me.Line298.Y1 = 1.916667!
+        Me.Line298.Y2 = 1.916667!
+        '
+        'txtOtherDescription
+        '
+        Me.txtOtherDescription.CanGrow = False
+        Me.txtOtherDescription.DataField = "OtherDescription"
+        Me.txtOtherDescription.Height = 0.4583333!
+        Me.txtOtherDescription.Left = 0.5520833!
+        Me.txtOtherDescription.Name = "txtOtherDescription"
+        Me.txtOtherDescription.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
+    "8pt; font-weight: normal; text-align: left; text-decoration: underline; white-sp" &
+    "ace: inherit; ddo-wrap-mode: inherit"
+        Me.txtOtherDescription.Tag = "Source=OtherDescription;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtOtherDescription.Text = "OtherDescription"
+        Me.txtOtherDescription.Top = 8.40625!
+        Me.txtOtherDescription.Width = 3.25!
+        '
+        'Label301
+        '
+        Me.Label301.Height = 0.1666667!
+        Me.Label301.HyperLink = Nothing
+        Me.Label301.Left = 1.729167!
+        Me.Label301.Name = "Label301"
+        Me.Label301.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label301.Tag = ""
+        Me.Label301.Text = "su caso ha sido remitido a la siguiente"
+        Me.Label301.Top = 7.864583!
+        Me.Label301.Width = 1.947917!
+        '
+        'Label302
+        '
+        Me.Label302.Height = 0.1666667!
+        Me.Label302.HyperLink = Nothing
+        Me.Label302.Left = 0.05208333!
+        Me.Label302.Name = "Label302"
+        Me.Label302.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label302.Tag = ""
+        Me.Label302.Text = "agencia"
+        Me.Label302.Top = 8.03125!
+        Me.Label302.Width = 0.3958333!
+        '
+        'Label303
+        '
+        Me.Label303.Height = 0.1666667!
+        Me.Label303.HyperLink = Nothing
+        Me.Label303.Left = 0.05208333!
+        Me.Label303.Name = "Label303"
+        Me.Label303.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label303.Tag = ""
+        Me.Label303.Text = "Número de Teléfono:"
+        Me.Label303.Top = 8.197917!
+        Me.Label303.Width = 1.010417!
+        '
+        'txtForwardedDate
+        '
+        Me.txtForwardedDate.DataField = "ForwardedDate"
+        Me.txtForwardedDate.Height = 0.1666667!
+        Me.txtForwardedDate.Left = 1.052083!
+        Me.txtForwardedDate.Name = "txtForwardedDate"
+        Me.txtForwardedDate.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
+    "8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: 1" &
+    "; ddo-wrap-mode: nowrap"
+        Me.txtForwardedDate.Tag = "Source=ForwardedDate;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtForwardedDate.Text = "ForwardedDate"
+        Me.txtForwardedDate.Top = 7.864583!
+        Me.txtForwardedDate.Width = 0.6770833!
+        '
+        'Label304
+        '
+        Me.Label304.Height = 0.1666667!
+        Me.Label304.HyperLink = Nothing
+        Me.Label304.Left = 0.05208333!
+        Me.Label304.Name = "Label304"
+        Me.Label304.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label304.Tag = ""
+        Me.Label304.Text = "agencia.  A partir de"
+        Me.Label304.Top = 7.864583!
+        Me.Label304.Width = 1.0!
+        '
+        'txtForwardedAgency
+        '
+        Me.txtForwardedAgency.DataField = "ForwardedAgency"
+        Me.txtForwardedAgency.Height = 0.1666667!
+        Me.txtForwardedAgency.Left = 0.4479167!
+        Me.txtForwardedAgency.Name = "txtForwardedAgency"
+        Me.txtForwardedAgency.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
+    "8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: 1" &
+    "; ddo-wrap-mode: nowrap"
+        Me.txtForwardedAgency.Tag = "Source=ForwardedAgency;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtForwardedAgency.Text = "ForwardedAgency"
+        Me.txtForwardedAgency.Top = 8.03125!
+        Me.txtForwardedAgency.Width = 2.21875!
+        '
+        'txtAgencyPhoneNumber
+        '
+        Me.txtAgencyPhoneNumber.DataField = "AgencyPhoneNumber"
+        Me.txtAgencyPhoneNumber.Height = 0.1666667!
+        Me.txtAgencyPhoneNumber.Left = 1.0625!
+        Me.txtAgencyPhoneNumber.Name = "txtAgencyPhoneNumber"
+        Me.txtAgencyPhoneNumber.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size:" &
+    " 8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: " &
+    "1; ddo-wrap-mode: nowrap"
+        Me.txtAgencyPhoneNumber.Tag = "Source=AgencyPhoneNumber;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtAgencyPhoneNumber.Text = "AgencyPhoneNumber"
+        Me.txtAgencyPhoneNumber.Top = 8.197917!
+        Me.txtAgencyPhoneNumber.Width = 0.9583333!
+        '
+        'Label305
+        '
+        Me.Label305.Height = 0.1666667!
+        Me.Label305.HyperLink = Nothing
+        Me.Label305.Left = 2.34375!
+        Me.Label305.Name = "Label305"
+        Me.Label305.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left; ddo-char-set: 1"
+        Me.Label305.Tag = ""
+        Me.Label305.Text = "tiene "
+        Me.Label305.Top = 7.197917!
+        Me.Label305.Width = 0.3020833!
+        '
+        'Label306
+        '
+        Me.Label306.Height = 0.2916667!
+        Me.Label306.HyperLink = Nothing
+        Me.Label306.Left = 0.05208333!
+        Me.Label306.Name = "Label306"
+        Me.Label306.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: normal; " &
+    "text-align: left"
+        Me.Label306.Tag = ""
+        Me.Label306.Text = "lo cual sobrepasa la edad para la cual podemos pagar por los servicios. El niño no" &
+    " está desabilitado ni tampoco está bajo la supervisión de la Corte."
+        Me.Label306.Top = 7.364583!
+        Me.Label306.Width = 3.75!
+        '
+        'txtOverAgeLimitChildName
+        '
+        Me.txtOverAgeLimitChildName.DataField = "OverAgeLimitChildName"
+        Me.txtOverAgeLimitChildName.Height = 0.1666667!
+        Me.txtOverAgeLimitChildName.Left = 0.6666667!
+        Me.txtOverAgeLimitChildName.Name = "txtOverAgeLimitChildName"
+        Me.txtOverAgeLimitChildName.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size:" &
+    " 8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: " &
+    "1; ddo-wrap-mode: nowrap"
+        Me.txtOverAgeLimitChildName.Tag = "Source=OverAgeLimitChildName;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtOverAgeLimitChildName.Text = "OverAgeLimitChildName"
+        Me.txtOverAgeLimitChildName.Top = 7.197917!
+        Me.txtOverAgeLimitChildName.Width = 1.677083!
+        '
+        'txtOverAgeLimitChildAge
+        '
+        Me.txtOverAgeLimitChildAge.DataField = "OverAgeLimitChildAge"
+        Me.txtOverAgeLimitChildAge.Height = 0.1666667!
+        Me.txtOverAgeLimitChildAge.Left = 2.635417!
+        Me.txtOverAgeLimitChildAge.Name = "txtOverAgeLimitChildAge"
+        Me.txtOverAgeLimitChildAge.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size:" &
+    " 8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: " &
+    "1; ddo-wrap-mode: nowrap"
+        Me.txtOverAgeLimitChildAge.Tag = "Source=OverAgeLimitChildAge;EnableMode=12;Edited=0;DataType=19;Clear=-1"
+        Me.txtOverAgeLimitChildAge.Text = "OverAgeLimitChildAge"
+        Me.txtOverAgeLimitChildAge.Top = 7.197917!
+        Me.txtOverAgeLimitChildAge.Width = 0.25!
+        '
+        'Label308
+        '
+        Me.Label308.Height = 0.1666667!
+        Me.Label308.HyperLink = Nothing
+        Me.Label308.Left = 2.885417!
+        Me.Label308.Name = "Label308"
+        Me.Label308.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: bold; te" &
+    "xt-align: left"
+        Me.Label308.Tag = ""
+        Me.Label308.Text = "o más de edad,"
+        Me.Label308.Top = 7.197917!
+        Me.Label308.Width = 0.71875!
+        '
+        'txtNoInformationDescription
+        '
+        Me.txtNoInformationDescription.DataField = "NoInformationDescription"
+        Me.txtNoInformationDescription.Height = 0.3020833!
+        Me.txtNoInformationDescription.Left = 0.05208333!
+        Me.txtNoInformationDescription.Name = "txtNoInformationDescription"
+        Me.txtNoInformationDescription.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size:" &
+    " 8pt; font-weight: normal; text-align: left; text-decoration: underline"
+        Me.txtNoInformationDescription.Tag = "Source=NoInformationDescription;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtNoInformationDescription.Text = "NoInformationDescription"
+        Me.txtNoInformationDescription.Top = 6.4375!
+        Me.txtNoInformationDescription.Width = 3.75!
+        '
+        'txtCounty
+        '
+        Me.txtCounty.DataField = "County"
+        Me.txtCounty.Height = 0.1666667!
+        Me.txtCounty.Left = 1.760417!
+        Me.txtCounty.Name = "txtCounty"
+        Me.txtCounty.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
+    "8pt; font-weight: normal; text-align: left; white-space: nowrap; ddo-char-set: 1" &
+    "; ddo-wrap-mode: nowrap"
+        Me.txtCounty.Tag = "Source=OverAgeLimitChildName;EnableMode=12;Edited=0;DataType=10;Clear=-1"
+        Me.txtCounty.Text = "County"
+        Me.txtCounty.Top = 6.78125!
+        Me.txtCounty.Width = 1.75!
+        '
+        'Line322
+        '
+        Me.Line322.Height = 0.0!
+        Me.Line322.Left = 1.635417!
+        Me.Line322.LineWeight = 0.0!
+        Me.Line322.Name = "Line322"
+        Me.Line322.Tag = ""
+        Me.Line322.Top = 6.947917!
+        Me.Line322.Width = 1.916666!
+        Me.Line322.X1 = 1.635417!
+        Me.Line322.X2 = 3.552083!
+        Me.Line322.Y1 = 6.947917!
+        Me.Line322.Y2 = 6.947917!
+        '
+        'Line323
+        '
+        Me.Line323.Height = 0.0!
+        Me.Line323.Left = 0.6666667!
+        Me.Line323.LineWeight = 0.0!
+        Me.Line323.Name = "Line323"
+        Me.Line323.Tag = ""
+        Me.Line323.Top = 7.364583!
+        Me.Line323.Width = 1.6875!
+        Me.Line323.X1 = 0.6666667!
+        Me.Line323.X2 = 2.354167!
+        Me.Line323.Y1 = 7.364583!
+        Me.Line323.Y2 = 7.364583!
+        '
+        'Line324
+        '
+        Me.Line324.Height = 0.0!
+        Me.Line324.Left = 2.635417!
+        Me.Line324.LineWeight = 0.0!
+        Me.Line324.Name = "Line324"
+        Me.Line324.Tag = ""
+        Me.Line324.Top = 7.364583!
+        Me.Line324.Width = 0.25!
+        Me.Line324.X1 = 2.635417!
+        Me.Line324.X2 = 2.885417!
+        Me.Line324.Y1 = 7.364583!
+        Me.Line324.Y2 = 7.364583!
+        '
+        'Line325
+        '
+        Me.Line325.Height = 0.0!
+        Me.Line325.Left = 1.020833!
+        Me.Line325.LineWeight = 0.0!
+        Me.Line325.Name = "Line325"
+        Me.Line325.Tag = ""
+        Me.Line325.Top = 8.03125!
+        Me.Line325.Width = 0.71875!
+        Me.Line325.X1 = 1.020833!
+        Me.Line325.X2 = 1.739583!
+        Me.Line325.Y1 = 8.03125!
+        Me.Line325.Y2 = 8.03125!
+        '
+        'Line326
+        '
+        Me.Line326.Height = 0.0!
+        Me.Line326.Left = 0.4479167!
+        Me.Line326.LineWeight = 0.0!
+        Me.Line326.Name = "Line326"
+        Me.Line326.Tag = ""
+        Me.Line326.Top = 8.197917!
+        Me.Line326.Width = 2.25!
+        Me.Line326.X1 = 0.4479167!
+        Me.Line326.X2 = 2.697917!
+        Me.Line326.Y1 = 8.197917!
+        Me.Line326.Y2 = 8.197917!
+        '
+        'Line327
+        '
+        Me.Line327.Height = 0.0!
+        Me.Line327.Left = 1.0625!
+        Me.Line327.LineWeight = 0.0!
+        Me.Line327.Name = "Line327"
+        Me.Line327.Tag = ""
+        Me.Line327.Top = 8.364583!
+        Me.Line327.Width = 0.96875!
+        Me.Line327.X1 = 1.0625!
+        Me.Line327.X2 = 2.03125!
+        Me.Line327.Y1 = 8.364583!
+        Me.Line327.Y2 = 8.364583!
+        '
+        'Label25
+        '
+        Me.Label25.Height = 0.2083333!
+        Me.Label25.HyperLink = Nothing
+        Me.Label25.Left = 0.04166667!
+        Me.Label25.Name = "Label25"
+        Me.Label25.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label25.Tag = ""
+        Me.Label25.Text = "(DESTINARIO)"
+        Me.Label25.Top = 1.833333!
+        Me.Label25.Width = 1.166667!
+        '
+        'Line265
+        '
+        Me.Line265.Height = 0.208334!
+        Me.Line265.Left = 0.08333334!
+        Me.Line265.LineWeight = 0.0!
+        Me.Line265.Name = "Line265"
+        Me.Line265.Tag = ""
+        Me.Line265.Top = 2.208333!
+        Me.Line265.Width = 0.0!
+        Me.Line265.X1 = 0.08333334!
+        Me.Line265.X2 = 0.08333334!
+        Me.Line265.Y1 = 2.208333!
+        Me.Line265.Y2 = 2.416667!
+        '
+        'Line266
+        '
+        Me.Line266.Height = 0.0!
+        Me.Line266.Left = 0.08333334!
+        Me.Line266.LineWeight = 0.0!
+        Me.Line266.Name = "Line266"
+        Me.Line266.Tag = ""
+        Me.Line266.Top = 2.208333!
+        Me.Line266.Width = 0.2916667!
+        Me.Line266.X1 = 0.08333334!
+        Me.Line266.X2 = 0.375!
+        Me.Line266.Y1 = 2.208333!
+        Me.Line266.Y2 = 2.208333!
+        '
+        'Line267
+        '
+        Me.Line267.Height = 0.208333!
+        Me.Line267.Left = 0.08333334!
+        Me.Line267.LineWeight = 0.0!
+        Me.Line267.Name = "Line267"
+        Me.Line267.Tag = ""
+        Me.Line267.Top = 2.666667!
+        Me.Line267.Width = 0.0!
+        Me.Line267.X1 = 0.08333334!
+        Me.Line267.X2 = 0.08333334!
+        Me.Line267.Y1 = 2.666667!
+        Me.Line267.Y2 = 2.875!
+        '
+        'Line268
+        '
+        Me.Line268.Height = 0.0!
+        Me.Line268.Left = 0.08333334!
+        Me.Line268.LineWeight = 0.0!
+        Me.Line268.Name = "Line268"
+        Me.Line268.Tag = ""
+        Me.Line268.Top = 2.875!
+        Me.Line268.Width = 0.2916667!
+        Me.Line268.X1 = 0.08333334!
+        Me.Line268.X2 = 0.375!
+        Me.Line268.Y1 = 2.875!
+        Me.Line268.Y2 = 2.875!
+        '
+        'Line269
+        '
+        Me.Line269.Height = 0.208333!
+        Me.Line269.Left = 3.083333!
+        Me.Line269.LineWeight = 0.0!
+        Me.Line269.Name = "Line269"
+        Me.Line269.Tag = ""
+        Me.Line269.Top = 2.666667!
+        Me.Line269.Width = 0.0!
+        Me.Line269.X1 = 3.083333!
+        Me.Line269.X2 = 3.083333!
+        Me.Line269.Y1 = 2.666667!
+        Me.Line269.Y2 = 2.875!
+        '
+        'Line270
+        '
+        Me.Line270.Height = 0.0!
+        Me.Line270.Left = 2.791667!
+        Me.Line270.LineWeight = 0.0!
+        Me.Line270.Name = "Line270"
+        Me.Line270.Tag = ""
+        Me.Line270.Top = 2.875!
+        Me.Line270.Width = 0.291666!
+        Me.Line270.X1 = 2.791667!
+        Me.Line270.X2 = 3.083333!
+        Me.Line270.Y1 = 2.875!
+        Me.Line270.Y2 = 2.875!
+        '
+        'Line271
+        '
+        Me.Line271.Height = 0.208334!
+        Me.Line271.Left = 3.083333!
+        Me.Line271.LineWeight = 0.0!
+        Me.Line271.Name = "Line271"
+        Me.Line271.Tag = ""
+        Me.Line271.Top = 2.208333!
+        Me.Line271.Width = 0.0!
+        Me.Line271.X1 = 3.083333!
+        Me.Line271.X2 = 3.083333!
+        Me.Line271.Y1 = 2.208333!
+        Me.Line271.Y2 = 2.416667!
+        '
+        'Line272
+        '
+        Me.Line272.Height = 0.0!
+        Me.Line272.Left = 2.791667!
+        Me.Line272.LineWeight = 0.0!
+        Me.Line272.Name = "Line272"
+        Me.Line272.Tag = ""
+        Me.Line272.Top = 2.208333!
+        Me.Line272.Width = 0.291666!
+        Me.Line272.X1 = 2.791667!
+        Me.Line272.X2 = 3.083333!
+        Me.Line272.Y1 = 2.208333!
+        Me.Line272.Y2 = 2.208333!
+        '
+        'Text281
+        '
+        Me.Text281.DataField = "FamilyName"
+        Me.Text281.Height = 0.1666667!
+        Me.Text281.Left = 0.2083333!
+        Me.Text281.Name = "Text281"
+        Me.Text281.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text281.Tag = ""
+        Me.Text281.Text = "FamilyName"
+        Me.Text281.Top = 2.25!
+        Me.Text281.Width = 2.833333!
+        '
+        'Text282
+        '
+        Me.Text282.DataField = "StreetAddress"
+        Me.Text282.Height = 0.1666667!
+        Me.Text282.Left = 0.2083333!
+        Me.Text282.Name = "Text282"
+        Me.Text282.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text282.Tag = ""
+        Me.Text282.Text = "StreetAddress"
+        Me.Text282.Top = 2.458333!
+        Me.Text282.Width = 2.833333!
+        '
+        'Text283
+        '
+        Me.Text283.DataField = "CityStateZip"
+        Me.Text283.Height = 0.1666667!
+        Me.Text283.Left = 0.2083333!
+        Me.Text283.Name = "Text283"
+        Me.Text283.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap; ddo-char-set: 1; ddo-wrap-mode: nowrap"
+        Me.Text283.Tag = ""
+        Me.Text283.Text = "=([CityState]) & "" "" & (FormatField([ZipCode],""ZipCode""))"
+        Me.Text283.Top = 2.666667!
+        Me.Text283.Width = 2.833333!
+        '
+        'Comments
+        '
+        Me.Comments.DataField = "Comments"
+        Me.Comments.Height = 2.5!
+        Me.Comments.Left = 4.291667!
+        Me.Comments.Name = "Comments"
+        Me.Comments.Style = "background-color: White; color: Black; font-family: Times New Roman; font-weight:" &
+    " normal; text-align: left; ddo-char-set: 1"
+        Me.Comments.Tag = ""
+        Me.Comments.Text = "Comments"
+        Me.Comments.Top = 6.958333!
+        Me.Comments.Width = 3.458333!
+        '
+        'CheckBox11
+        '
+        Me.CheckBox11.DataField = "WelfareToWorkSanctioned"
+        Me.CheckBox11.Height = 0.125!
+        Me.CheckBox11.Left = 0.052!
+        Me.CheckBox11.Name = "CheckBox11"
+        Me.CheckBox11.Style = ""
+        Me.CheckBox11.Text = ""
+        Me.CheckBox11.Top = 4.365!
+        Me.CheckBox11.Width = 0.17!
+        '
+        'CheckBox12
+        '
+        Me.CheckBox12.DataField = "WelfareToWorkNonCompliance"
+        Me.CheckBox12.Height = 0.1667!
+        Me.CheckBox12.Left = 0.052!
+        Me.CheckBox12.Name = "CheckBox12"
+        Me.CheckBox12.Style = ""
+        Me.CheckBox12.Text = ""
+        Me.CheckBox12.Top = 5.146!
+        Me.CheckBox12.Width = 0.1806!
+        '
+        'CheckBox16
+        '
+        Me.CheckBox16.DataField = "CalWORKsEnded"
+        Me.CheckBox16.Height = 0.1667!
+        Me.CheckBox16.Left = 0.042!
+        Me.CheckBox16.Name = "CheckBox16"
+        Me.CheckBox16.Style = ""
+        Me.CheckBox16.Text = ""
+        Me.CheckBox16.Top = 5.937!
+        Me.CheckBox16.Width = 0.1806!
+        '
+        'CheckBox17
+        '
+        Me.CheckBox17.DataField = "NoInformation"
+        Me.CheckBox17.Height = 0.1667!
+        Me.CheckBox17.Left = 0.052!
+        Me.CheckBox17.Name = "CheckBox17"
+        Me.CheckBox17.Style = ""
+        Me.CheckBox17.Text = ""
+        Me.CheckBox17.Top = 6.271!
+        Me.CheckBox17.Width = 0.1806!
+        '
+        'CheckBox18
+        '
+        Me.CheckBox18.DataField = "Moved"
+        Me.CheckBox18.Height = 0.1667!
+        Me.CheckBox18.Left = 0.052!
+        Me.CheckBox18.Name = "CheckBox18"
+        Me.CheckBox18.Style = ""
+        Me.CheckBox18.Text = ""
+        Me.CheckBox18.Top = 6.792!
+        Me.CheckBox18.Width = 0.1806!
+        '
+        'CheckBox15
+        '
+        Me.CheckBox15.DataField = "StopPayment"
+        Me.CheckBox15.Height = 0.1667!
+        Me.CheckBox15.Left = 0.052!
+        Me.CheckBox15.Name = "CheckBox15"
+        Me.CheckBox15.Style = ""
+        Me.CheckBox15.Text = ""
+        Me.CheckBox15.Top = 6.99!
+        Me.CheckBox15.Width = 0.1806!
+        '
+        'CheckBox14
+        '
+        Me.CheckBox14.DataField = "OverAgeLimit"
+        Me.CheckBox14.Height = 0.1667!
+        Me.CheckBox14.Left = 0.042!
+        Me.CheckBox14.Name = "CheckBox14"
+        Me.CheckBox14.Style = ""
+        Me.CheckBox14.Text = ""
+        Me.CheckBox14.Top = 7.198!
+        Me.CheckBox14.Width = 0.1806!
+        '
+        'CheckBox13
+        '
+        Me.CheckBox13.DataField = "RequestAnotherAgency"
+        Me.CheckBox13.Height = 0.1667!
+        Me.CheckBox13.Left = 0.042!
+        Me.CheckBox13.Name = "CheckBox13"
+        Me.CheckBox13.Style = ""
+        Me.CheckBox13.Text = ""
+        Me.CheckBox13.Top = 7.698!
+        Me.CheckBox13.Width = 0.1806!
+        '
+        'CheckBox19
+        '
+        Me.CheckBox19.DataField = "Other"
+        Me.CheckBox19.Height = 0.1667!
+        Me.CheckBox19.Left = 0.052!
+        Me.CheckBox19.Name = "CheckBox19"
+        Me.CheckBox19.Style = ""
+        Me.CheckBox19.Text = ""
+        Me.CheckBox19.Top = 8.406!
+        Me.CheckBox19.Width = 0.1806!
+        '
+        'GroupHeader1
+        '
+        Me.GroupHeader1.Height = 0.0!
+        Me.GroupHeader1.Name = "GroupHeader1"
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label55, Me.Label48, Me.Label45, Me.Label109, Me.Label50, Me.Label7, Me.Label1, Me.Box11, Me.Label3, Me.Label5, Me.Label9, Me.Label17, Me.Label18, Me.Label19, Me.Label20, Me.Label11, Me.Label13, Me.Label27, Me.Label29, Me.Label30, Me.Label31, Me.Label32, Me.Label33, Me.Label311, Me.Label35, Me.Label36, Me.Label37, Me.Label38, Me.Label15, Me.Label23, Me.Label41, Me.Label24, Me.Label26, Me.Label313, Me.Label49, Me.Label52, Me.Label59, Me.Label60, Me.Label61, Me.Label62, Me.Label63, Me.Label66, Me.Label67, Me.Label68, Me.Label69, Me.Label72, Me.Label73, Me.Label74, Me.Label75, Me.Label76, Me.Label78, Me.Label79, Me.Label82, Me.Line83, Me.Label85, Me.Label87, Me.Label89, Me.Label91, Me.Line92, Me.Label93, Me.Line94, Me.Line95, Me.Line96, Me.Line97, Me.Line98, Me.Label102, Me.Label104, Me.Label105, Me.Line106, Me.Line107, Me.Label110, Me.Line111, Me.Line112, Me.Line113, Me.Line114, Me.Line115, Me.Line116, Me.Line117, Me.Line118, Me.Line119, Me.Label120, Me.Label121, Me.Label122, Me.Label123, Me.Label124, Me.Label125, Me.Label126, Me.Label127, Me.Label128, Me.Label131, Me.Label132, Me.Line133, Me.Line134, Me.Line135, Me.Line136, Me.Label137, Me.Label138, Me.Label139, Me.Label140, Me.Label141, Me.Line142, Me.txtHearingAddress1, Me.txtHearingAddress2, Me.txtHearingCityStateZipCode, Me.txtLocalLegalAidAddress1, Me.txtLocalLegalAidAddress, Me.txtLocalLegalAidCityStateZipCode, Me.Label314, Me.Label28, Me.Label39, Me.Label40, Me.CheckBox1, Me.CheckBox2, Me.CheckBox3, Me.CheckBox4, Me.CheckBox5, Me.CheckBox6, Me.CheckBox7, Me.CheckBox8, Me.CheckBox9, Me.CheckBox10})
+        Me.GroupFooter1.Height = 10.16667!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        '
+        'Label55
+        '
+        Me.Label55.Height = 0.9166667!
+        Me.Label55.HyperLink = Nothing
+        Me.Label55.Left = 0.0!
+        Me.Label55.Name = "Label55"
+        Me.Label55.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label55.Tag = ""
+        Me.Label55.Text = resources.GetString("Label55.Text")
+        Me.Label55.Top = 9.083333!
+        Me.Label55.Width = 4.097!
+        '
+        'Label48
+        '
+        Me.Label48.Height = 0.75!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 0.0!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label48.Tag = ""
+        Me.Label48.Text = resources.GetString("Label48.Text")
+        Me.Label48.Top = 8.083333!
+        Me.Label48.Width = 3.888668!
+        '
+        'Label45
+        '
+        Me.Label45.Height = 0.5!
+        Me.Label45.HyperLink = Nothing
+        Me.Label45.Left = 0.0!
+        Me.Label45.Name = "Label45"
+        Me.Label45.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label45.Tag = ""
+        Me.Label45.Text = resources.GetString("Label45.Text")
+        Me.Label45.Top = 7.583333!
+        Me.Label45.Width = 4.138668!
+        '
+        'Label109
+        '
+        Me.Label109.Height = 0.125!
+        Me.Label109.HyperLink = Nothing
+        Me.Label109.Left = 4.291646!
+        Me.Label109.Name = "Label109"
+        Me.Label109.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label109.Tag = ""
+        Me.Label109.Text = "NOMBRE DE LA PERSONA A  A QUIEN LE NEGARON, CAMBIARON O PARRON LOS BENEFICIOS"
+        Me.Label109.Top = 6.875!
+        Me.Label109.Width = 3.708343!
+        '
+        'Label50
+        '
+        Me.Label50.Height = 0.25!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 0.0!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
+        Me.Label50.Tag = ""
+        Me.Label50.Text = "                                       La oficina de bienestar le dará informac" &
+    "ión cuando usted la pida."
+        Me.Label50.Top = 8.833333!
+        Me.Label50.Width = 3.888668!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.75!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 0.04166669!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left"
+        Me.Label7.Tag = ""
+        Me.Label7.Text = resources.GetString("Label7.Text")
+        Me.Label7.Top = 0.2916667!
+        Me.Label7.Width = 4.055334!
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.25!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0.04166669!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Black; font-size: 14pt; font-weight: bold; text-align: left"
+        Me.Label1.Tag = ""
+        Me.Label1.Text = "SU DERECHO A UNA AUDIENCIA"
+        Me.Label1.Top = 0.04166668!
+        Me.Label1.Width = 4.055334!
+        '
+        'Box11
+        '
+        Me.Box11.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box11.Height = 1.083333!
+        Me.Box11.Left = 0.0!
+        Me.Box11.Name = "Box11"
+        Me.Box11.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, Single), Nothing, Nothing, Nothing, Nothing)
+        Me.Box11.Tag = ""
+        Me.Box11.Top = 0.0!
+        Me.Box11.Width = 4.138668!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.4583333!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0.0!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label3.Tag = ""
+        Me.Label3.Text = resources.GetString("Label3.Text")
+        Me.Label3.Top = 1.208333!
+        Me.Label3.Width = 4.138668!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.2916667!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 0.1666671!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label5.Tag = ""
+        Me.Label5.Text = "Su asistencia monetaria/Medi-Cal no cambiará mientras espera a que se lleve a cabo" &
+    " la audiencia."
+        Me.Label5.Top = 1.666667!
+        Me.Label5.Width = 3.472!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.2916667!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 0.1666671!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label9.Tag = ""
+        Me.Label9.Text = "Es posible que sus servicios de cuidado de niños no cambien mientras espera a que " &
+    "se lleve a cabo la audiencia." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label9.Top = 1.958333!
+        Me.Label9.Width = 3.472!
+        '
+        'Label17
+        '
+        Me.Label17.Height = 0.4583333!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 0.1666671!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label17.Tag = ""
+        Me.Label17.Text = "Sus estampillas para comida no cambiarán mientras espera a que se lleve a cabo la " &
+    "audiencia o hasta el final de su período de certificación, lo que ocurra antes." &
+    Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label17.Top = 2.25!
+        Me.Label17.Width = 3.472!
+        '
+        'Label18
+        '
+        Me.Label18.Height = 0.2916667!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 0.0!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label18.Tag = ""
+        Me.Label18.Text = "*"
+        Me.Label18.Top = 1.666667!
+        Me.Label18.Width = 0.1386668!
+        '
+        'Label19
+        '
+        Me.Label19.Height = 0.2916667!
+        Me.Label19.HyperLink = Nothing
+        Me.Label19.Left = 0.0!
+        Me.Label19.Name = "Label19"
+        Me.Label19.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label19.Tag = ""
+        Me.Label19.Text = "*"
+        Me.Label19.Top = 1.958333!
+        Me.Label19.Width = 0.1386668!
+        '
+        'Label20
+        '
+        Me.Label20.Height = 0.4583333!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 0.0!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label20.Tag = ""
+        Me.Label20.Text = "*"
+        Me.Label20.Top = 2.25!
+        Me.Label20.Width = 0.1386668!
+        '
+        'Label11
+        '
+        Me.Label11.Height = 0.75!
+        Me.Label11.HyperLink = Nothing
+        Me.Label11.Left = 0.0!
+        Me.Label11.Name = "Label11"
+        Me.Label11.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label11.Tag = ""
+        Me.Label11.Text = resources.GetString("Label11.Text")
+        Me.Label11.Top = 2.833333!
+        Me.Label11.Width = 3.972!
+        '
+        'Label13
+        '
+        Me.Label13.Height = 0.1666667!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 0.208334!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label13.Tag = ""
+        Me.Label13.Text = "Asist. monetaria"
+        Me.Label13.Top = 3.625!
+        Me.Label13.Width = 0.9720001!
+        '
+        'Label27
+        '
+        Me.Label27.Height = 0.1666667!
+        Me.Label27.HyperLink = Nothing
+        Me.Label27.Left = 1.458334!
+        Me.Label27.Name = "Label27"
+        Me.Label27.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label27.Tag = ""
+        Me.Label27.Text = "Estamp. para comida"
+        Me.Label27.Top = 3.625!
+        Me.Label27.Width = 1.263667!
+        '
+        'Label29
+        '
+        Me.Label29.Height = 0.1666667!
+        Me.Label29.HyperLink = Nothing
+        Me.Label29.Left = 3.042001!
+        Me.Label29.Name = "Label29"
+        Me.Label29.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label29.Tag = ""
+        Me.Label29.Text = "Cuidado de niños"
+        Me.Label29.Top = 3.63!
+        Me.Label29.Width = 1.055333!
+        '
+        'Label30
+        '
+        Me.Label30.Height = 0.1666667!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 0.0!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label30.Tag = ""
+        Me.Label30.Text = "Mientras que espera la decisión de una audiencia relacionada a:"
+        Me.Label30.Top = 3.916667!
+        Me.Label30.Width = 4.138668!
+        '
+        'Label31
+        '
+        Me.Label31.Height = 0.1666667!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 0.0!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left; text-decoratio" &
+    "n: underline"
+        Me.Label31.Tag = ""
+        Me.Label31.Text = "Programa para la Transición de la Asistencia Pública al Trabajo"
+        Me.Label31.Top = 4.083333!
+        Me.Label31.Width = 4.138668!
+        '
+        'Label32
+        '
+        Me.Label32.Height = 0.1666667!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 0.0!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label32.Tag = ""
+        Me.Label32.Text = "No tiene que participar en las actividades."
+        Me.Label32.Top = 4.458333!
+        Me.Label32.Width = 3.972!
+        '
+        'Label33
+        '
+        Me.Label33.Height = 0.2916667!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 0.1666671!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label33.Tag = ""
+        Me.Label33.Text = "Para recibir esos servicios de apoyo, tiene que participar en la actvidad en que e" &
+    "l condado le pidió que participara." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label33.Top = 5.5!
+        Me.Label33.Width = 3.763668!
+        '
+        'Label311
+        '
+        Me.Label311.Height = 0.4583333!
+        Me.Label311.HyperLink = Nothing
+        Me.Label311.Left = 0.1666671!
+        Me.Label311.Name = "Label311"
+        Me.Label311.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label311.Tag = ""
+        Me.Label311.Text = resources.GetString("Label311.Text")
+        Me.Label311.Top = 5.791667!
+        Me.Label311.Width = 3.763668!
+        '
+        'Label35
+        '
+        Me.Label35.Height = 0.2916667!
+        Me.Label35.HyperLink = Nothing
+        Me.Label35.Left = 0.0!
+        Me.Label35.Name = "Label35"
+        Me.Label35.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label35.Tag = ""
+        Me.Label35.Text = "*"
+        Me.Label35.Top = 5.5!
+        Me.Label35.Width = 0.1386668!
+        '
+        'Label36
+        '
+        Me.Label36.Height = 0.4583333!
+        Me.Label36.HyperLink = Nothing
+        Me.Label36.Left = 0.0!
+        Me.Label36.Name = "Label36"
+        Me.Label36.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label36.Tag = ""
+        Me.Label36.Text = "*"
+        Me.Label36.Top = 5.791667!
+        Me.Label36.Width = 0.1386668!
+        '
+        'Label37
+        '
+        Me.Label37.Height = 0.3333333!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 0.0!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left; text-decoratio" &
+    "n: underline"
+        Me.Label37.Tag = ""
+        Me.Label37.Text = "Cal-Learn (un programa de California para la educación de los" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "padres adolescentes que reciben asistencia monetaria):"
+        Me.Label37.Top = 6.333333!
+        Me.Label37.Width = 4.138668!
+        '
+        'Label38
+        '
+        Me.Label38.Height = 0.2916667!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 0.1666671!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label38.Tag = ""
+        Me.Label38.Text = "No puede participar en el Programa de Cal-Learn si le dijimos que no le podemos as" &
+    "istir."
+        Me.Label38.Top = 6.666667!
+        Me.Label38.Width = 3.555333!
+        '
+        'Label15
+        '
+        Me.Label15.Height = 0.2916667!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 0.1666671!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label15.Tag = ""
+        Me.Label15.Text = "Solamente pagaremos los servicios de apoyo de Cal-Learn si se trata de una activid" &
+    "ad aprobada."
+        Me.Label15.Top = 6.958333!
+        Me.Label15.Width = 3.555333!
+        '
+        'Label23
+        '
+        Me.Label23.Height = 0.2916667!
+        Me.Label23.HyperLink = Nothing
+        Me.Label23.Left = 0.0!
+        Me.Label23.Name = "Label23"
+        Me.Label23.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label23.Tag = ""
+        Me.Label23.Text = "*"
+        Me.Label23.Top = 6.666667!
+        Me.Label23.Width = 0.1386668!
+        '
+        'Label41
+        '
+        Me.Label41.Height = 0.2916667!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 0.0!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label41.Tag = ""
+        Me.Label41.Text = "*"
+        Me.Label41.Top = 6.958333!
+        Me.Label41.Width = 0.1386668!
+        '
+        'Label24
+        '
+        Me.Label24.Height = 0.1666667!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 0.0!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label24.Tag = ""
+        Me.Label24.Text = "OTRA INFORMACION"
+        Me.Label24.Top = 7.375!
+        Me.Label24.Width = 4.138668!
+        '
+        'Label26
+        '
+        Me.Label26.Height = 0.1666667!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 0.0!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label26.Tag = ""
+        Me.Label26.Text = "Miembros de planes de cuidado médico administrado de Medi-Cal:"
+        Me.Label26.Top = 7.583333!
+        Me.Label26.Width = 3.180333!
+        '
+        'Label313
+        '
+        Me.Label313.Height = 0.125!
+        Me.Label313.HyperLink = Nothing
+        Me.Label313.Left = 0.0!
+        Me.Label313.Name = "Label313"
+        Me.Label313.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label313.Tag = ""
+        Me.Label313.Text = "Mantenimiento de niños y/o en relación al cuidado de la salud:"
+        Me.Label313.Top = 8.083333!
+        Me.Label313.Width = 3.013668!
+        '
+        'Label49
+        '
+        Me.Label49.Height = 0.125!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 0.0!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label49.Tag = ""
+        Me.Label49.Text = "Planificación familiar:"
+        Me.Label49.Top = 8.833333!
+        Me.Label49.Width = 1.055333!
+        '
+        'Label52
+        '
+        Me.Label52.Height = 0.125!
+        Me.Label52.HyperLink = Nothing
+        Me.Label52.Left = 0.0!
+        Me.Label52.Name = "Label52"
+        Me.Label52.Style = "color: Black; font-size: 7pt; font-weight: bold; text-align: left"
+        Me.Label52.Tag = ""
+        Me.Label52.Text = "Expediente de audiencia:"
+        Me.Label52.Top = 9.083333!
+        Me.Label52.Width = 1.222!
+        '
+        'Label59
+        '
+        Me.Label59.Height = 0.2916667!
+        Me.Label59.HyperLink = Nothing
+        Me.Label59.Left = 0.0!
+        Me.Label59.Name = "Label59"
+        Me.Label59.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label59.Tag = ""
+        Me.Label59.Text = "Es posible que reciba pagos en relación al cuidado de niños para trabajar y partic" &
+    "ipar en actividades aprobadas por el condado antes de esta notificación."
+        Me.Label59.Top = 4.625!
+        Me.Label59.Width = 3.972!
+        '
+        'Label60
+        '
+        Me.Label60.Height = 0.2916667!
+        Me.Label60.HyperLink = Nothing
+        Me.Label60.Left = 0.0!
+        Me.Label60.Name = "Label60"
+        Me.Label60.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label60.Tag = ""
+        Me.Label60.Text = "Si le dijimos que los pagos para sus otros servicios de apoyo pararían, no recibirá" &
+    " más pagos, aunque participe en la actividad."
+        Me.Label60.Top = 4.916667!
+        Me.Label60.Width = 3.972!
+        '
+        'Label61
+        '
+        Me.Label61.Height = 0.2916667!
+        Me.Label61.HyperLink = Nothing
+        Me.Label61.Left = 0.0!
+        Me.Label61.Name = "Label61"
+        Me.Label61.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label61.Tag = ""
+        Me.Label61.Text = "Si le dijimos que pagaríamos sus otros servicios de apoyo, se le pagarán de acuerdo" &
+    " a la cantidad y de la manera que le indicamos en esta notificación."
+        Me.Label61.Top = 5.208333!
+        Me.Label61.Width = 3.972!
+        '
+        'Label62
+        '
+        Me.Label62.Height = 0.25!
+        Me.Label62.HyperLink = Nothing
+        Me.Label62.Left = 4.249979!
+        Me.Label62.Name = "Label62"
+        Me.Label62.Style = "color: Black; font-size: 14pt; font-weight: bold; text-align: left"
+        Me.Label62.Tag = ""
+        Me.Label62.Text = "PARA SOLICITAR UNA AUDIENCIA:"
+        Me.Label62.Top = 0.04166668!
+        Me.Label62.Width = 3.76401!
+        '
+        'Label63
+        '
+        Me.Label63.Height = 0.1666667!
+        Me.Label63.HyperLink = Nothing
+        Me.Label63.Left = 4.416646!
+        Me.Label63.Name = "Label63"
+        Me.Label63.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label63.Tag = ""
+        Me.Label63.Text = "Complete esta página."
+        Me.Label63.Top = 0.3333333!
+        Me.Label63.Width = 3.563343!
+        '
+        'Label66
+        '
+        Me.Label66.Height = 0.2916667!
+        Me.Label66.HyperLink = Nothing
+        Me.Label66.Left = 4.416646!
+        Me.Label66.Name = "Label66"
+        Me.Label66.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label66.Tag = ""
+        Me.Label66.Text = "Haga una copia de ambos lados de esta hoja para sus expedientes.  Si la pide, su t" &
+    "rabajador le dará una copia de esta hoja."
+        Me.Label66.Top = 0.5!
+        Me.Label66.Width = 3.583343!
+        '
+        'Label67
+        '
+        Me.Label67.Height = 0.1666667!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 4.416646!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label67.Tag = ""
+        Me.Label67.Text = "Envíe o lleve esta hoja a:"
+        Me.Label67.Top = 0.7916667!
+        Me.Label67.Width = 3.597342!
+        '
+        'Label68
+        '
+        Me.Label68.Height = 0.5833333!
+        Me.Label68.HyperLink = Nothing
+        Me.Label68.Left = 4.416646!
+        Me.Label68.Name = "Label68"
+        Me.Label68.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label68.Tag = ""
+        Me.Label68.Text = "O" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Llame gratuitamente al: 1-800-952-5253. Las personas sordas/con problemas del hab" &
+    "la que usan TDD* pueden llamar al 1-800-952-8349."
+        Me.Label68.Top = 1.541667!
+        Me.Label68.Width = 3.597342!
+        '
+        'Label69
+        '
+        Me.Label69.Height = 0.8333333!
+        Me.Label69.HyperLink = Nothing
+        Me.Label69.Left = 4.249979!
+        Me.Label69.Name = "Label69"
+        Me.Label69.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label69.Tag = ""
+        Me.Label69.Text = resources.GetString("Label69.Text")
+        Me.Label69.Top = 2.125!
+        Me.Label69.Width = 3.75001!
+        '
+        'Label72
+        '
+        Me.Label72.Height = 0.2916667!
+        Me.Label72.HyperLink = Nothing
+        Me.Label72.Left = 4.249979!
+        Me.Label72.Name = "Label72"
+        Me.Label72.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label72.Tag = ""
+        Me.Label72.Text = "Si no quiere ir a la audiencia solo, puede llevar a un amigo o a otra persona con" &
+    " usted."
+        Me.Label72.Top = 3.541667!
+        Me.Label72.Width = 3.764009!
+        '
+        'Label73
+        '
+        Me.Label73.Height = 0.1666667!
+        Me.Label73.HyperLink = Nothing
+        Me.Label73.Left = 4.249979!
+        Me.Label73.Name = "Label73"
+        Me.Label73.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label73.Tag = ""
+        Me.Label73.Text = "*"
+        Me.Label73.Top = 0.3333333!
+        Me.Label73.Width = 0.1386668!
+        '
+        'Label74
+        '
+        Me.Label74.Height = 0.2916667!
+        Me.Label74.HyperLink = Nothing
+        Me.Label74.Left = 4.249979!
+        Me.Label74.Name = "Label74"
+        Me.Label74.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label74.Tag = ""
+        Me.Label74.Text = "*"
+        Me.Label74.Top = 0.5!
+        Me.Label74.Width = 0.1386668!
+        '
+        'Label75
+        '
+        Me.Label75.Height = 0.1666667!
+        Me.Label75.HyperLink = Nothing
+        Me.Label75.Left = 4.249979!
+        Me.Label75.Name = "Label75"
+        Me.Label75.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label75.Tag = ""
+        Me.Label75.Text = "*"
+        Me.Label75.Top = 0.7916667!
+        Me.Label75.Width = 0.1386668!
+        '
+        'Label76
+        '
+        Me.Label76.Height = 0.4166667!
+        Me.Label76.HyperLink = Nothing
+        Me.Label76.Left = 4.249979!
+        Me.Label76.Name = "Label76"
+        Me.Label76.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: center"
+        Me.Label76.Tag = ""
+        Me.Label76.Text = "*"
+        Me.Label76.Top = 1.708333!
+        Me.Label76.Width = 0.1386668!
+        '
+        'Label78
+        '
+        Me.Label78.Height = 0.1666667!
+        Me.Label78.HyperLink = Nothing
+        Me.Label78.Left = 4.249979!
+        Me.Label78.Name = "Label78"
+        Me.Label78.Style = "color: Black; font-weight: bold; text-align: center"
+        Me.Label78.Tag = ""
+        Me.Label78.Text = "PETICION PARA UNA AUDIENCIA"
+        Me.Label78.Top = 3.875!
+        Me.Label78.Width = 3.764009!
+        '
+        'Label79
+        '
+        Me.Label79.Height = 0.2916667!
+        Me.Label79.HyperLink = Nothing
+        Me.Label79.Left = 4.249979!
+        Me.Label79.Name = "Label79"
+        Me.Label79.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label79.Tag = ""
+        Me.Label79.Text = "Deseo solicitar una audiencia a causa de una acción tomada por el Departamento de " &
+    "Bienestar Público del Condado de"
+        Me.Label79.Top = 4.083333!
+        Me.Label79.Width = 3.222!
+        '
+        'Label82
+        '
+        Me.Label82.Height = 0.1666667!
+        Me.Label82.HyperLink = Nothing
+        Me.Label82.Left = 6.958315!
+        Me.Label82.Name = "Label82"
+        Me.Label82.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label82.Tag = ""
+        Me.Label82.Text = "acerca de mi(s):"
+        Me.Label82.Top = 4.375!
+        Me.Label82.Width = 1.055333!
+        '
+        'Line83
+        '
+        Me.Line83.Height = 0.0!
+        Me.Line83.Left = 4.249979!
+        Me.Line83.LineWeight = 0.0!
+        Me.Line83.Name = "Line83"
+        Me.Line83.Tag = ""
+        Me.Line83.Top = 4.541667!
+        Me.Line83.Width = 2.625!
+        Me.Line83.X1 = 4.249979!
+        Me.Line83.X2 = 6.874979!
+        Me.Line83.Y1 = 4.541667!
+        Me.Line83.Y2 = 4.541667!
+        '
+        'Label85
+        '
+        Me.Label85.Height = 0.1666667!
+        Me.Label85.HyperLink = Nothing
+        Me.Label85.Left = 4.416646!
+        Me.Label85.Name = "Label85"
+        Me.Label85.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label85.Tag = ""
+        Me.Label85.Text = "Asistencia monetaria"
+        Me.Label85.Top = 4.583333!
+        Me.Label85.Width = 1.222!
+        '
+        'Label87
+        '
+        Me.Label87.Height = 0.1666667!
+        Me.Label87.HyperLink = Nothing
+        Me.Label87.Left = 5.916646!
+        Me.Label87.Name = "Label87"
+        Me.Label87.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label87.Tag = ""
+        Me.Label87.Text = "Estamp. para comida"
+        Me.Label87.Top = 4.583333!
+        Me.Label87.Width = 1.263667!
+        '
+        'Label89
+        '
+        Me.Label89.Height = 0.1666667!
+        Me.Label89.HyperLink = Nothing
+        Me.Label89.Left = 7.437989!
+        Me.Label89.Name = "Label89"
+        Me.Label89.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label89.Tag = ""
+        Me.Label89.Text = "Medi-Cal"
+        Me.Label89.Top = 4.583001!
+        Me.Label89.Width = 0.5620003!
+        '
+        'Label91
+        '
+        Me.Label91.Height = 0.1666667!
+        Me.Label91.HyperLink = Nothing
+        Me.Label91.Left = 4.416646!
+        Me.Label91.Name = "Label91"
+        Me.Label91.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label91.Tag = ""
+        Me.Label91.Text = "Otro (anote)"
+        Me.Label91.Top = 4.791667!
+        Me.Label91.Width = 0.6803334!
+        '
+        'Line92
+        '
+        Me.Line92.Height = 0.0!
+        Me.Line92.Left = 5.166646!
+        Me.Line92.LineWeight = 0.0!
+        Me.Line92.Name = "Line92"
+        Me.Line92.Tag = ""
+        Me.Line92.Top = 4.958333!
+        Me.Line92.Width = 2.833343!
+        Me.Line92.X1 = 5.166646!
+        Me.Line92.X2 = 7.999989!
+        Me.Line92.Y1 = 4.958333!
+        Me.Line92.Y2 = 4.958333!
+        '
+        'Label93
+        '
+        Me.Label93.Height = 0.1666667!
+        Me.Label93.HyperLink = Nothing
+        Me.Label93.Left = 4.249979!
+        Me.Label93.Name = "Label93"
+        Me.Label93.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label93.Tag = ""
+        Me.Label93.Text = "La rázon es la siguiente:"
+        Me.Label93.Top = 5.0!
+        Me.Label93.Width = 1.472!
+        '
+        'Line94
+        '
+        Me.Line94.Height = 0.0!
+        Me.Line94.Left = 5.791646!
+        Me.Line94.LineWeight = 0.0!
+        Me.Line94.Name = "Line94"
+        Me.Line94.Tag = ""
+        Me.Line94.Top = 5.166667!
+        Me.Line94.Width = 2.208343!
+        Me.Line94.X1 = 5.791646!
+        Me.Line94.X2 = 7.999989!
+        Me.Line94.Y1 = 5.166667!
+        Me.Line94.Y2 = 5.166667!
+        '
+        'Line95
+        '
+        Me.Line95.Height = 0.0!
+        Me.Line95.Left = 4.249979!
+        Me.Line95.LineWeight = 0.0!
+        Me.Line95.Name = "Line95"
+        Me.Line95.Tag = ""
+        Me.Line95.Top = 5.375!
+        Me.Line95.Width = 3.75001!
+        Me.Line95.X1 = 4.249979!
+        Me.Line95.X2 = 7.999989!
+        Me.Line95.Y1 = 5.375!
+        Me.Line95.Y2 = 5.375!
+        '
+        'Line96
+        '
+        Me.Line96.Height = 0.0!
+        Me.Line96.Left = 4.249979!
+        Me.Line96.LineWeight = 0.0!
+        Me.Line96.Name = "Line96"
+        Me.Line96.Tag = ""
+        Me.Line96.Top = 5.583333!
+        Me.Line96.Width = 3.75001!
+        Me.Line96.X1 = 4.249979!
+        Me.Line96.X2 = 7.999989!
+        Me.Line96.Y1 = 5.583333!
+        Me.Line96.Y2 = 5.583333!
+        '
+        'Line97
+        '
+        Me.Line97.Height = 0.0!
+        Me.Line97.Left = 4.249979!
+        Me.Line97.LineWeight = 0.0!
+        Me.Line97.Name = "Line97"
+        Me.Line97.Tag = ""
+        Me.Line97.Top = 5.791667!
+        Me.Line97.Width = 3.75001!
+        Me.Line97.X1 = 4.249979!
+        Me.Line97.X2 = 7.999989!
+        Me.Line97.Y1 = 5.791667!
+        Me.Line97.Y2 = 5.791667!
+        '
+        'Line98
+        '
+        Me.Line98.Height = 0.0!
+        Me.Line98.Left = 4.249979!
+        Me.Line98.LineWeight = 0.0!
+        Me.Line98.Name = "Line98"
+        Me.Line98.Tag = ""
+        Me.Line98.Top = 6.0!
+        Me.Line98.Width = 3.75001!
+        Me.Line98.X1 = 4.249979!
+        Me.Line98.X2 = 7.999989!
+        Me.Line98.Y1 = 6.0!
+        Me.Line98.Y2 = 6.0!
+        '
+        'Label102
+        '
+        Me.Label102.Height = 0.1666667!
+        Me.Label102.HyperLink = Nothing
+        Me.Label102.Left = 4.416646!
+        Me.Label102.Name = "Label102"
+        Me.Label102.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label102.Tag = ""
+        Me.Label102.Text = "Si necesita más espacio, marque aquí y adjunte otra hoja."
+        Me.Label102.Top = 6.041667!
+        Me.Label102.Width = 3.597343!
+        '
+        'Label104
+        '
+        Me.Label104.Height = 0.4583333!
+        Me.Label104.HyperLink = Nothing
+        Me.Label104.Left = 4.416646!
+        Me.Label104.Name = "Label104"
+        Me.Label104.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label104.Tag = ""
+        Me.Label104.Text = "Necesito que el estado me proporcione un intérprete gratuitamente. (Un familiar o " &
+    "un amigo no puede actuar como intérprete de usted en la audiencia.)"
+        Me.Label104.Top = 6.208333!
+        Me.Label104.Width = 3.597343!
+        '
+        'Label105
+        '
+        Me.Label105.Height = 0.1666667!
+        Me.Label105.HyperLink = Nothing
+        Me.Label105.Left = 4.416646!
+        Me.Label105.Name = "Label105"
+        Me.Label105.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label105.Tag = ""
+        Me.Label105.Text = "Mi idioma o dialecto es el:"
+        Me.Label105.Top = 6.666667!
+        Me.Label105.Width = 1.305333!
+        '
+        'Line106
+        '
+        Me.Line106.Height = 0.0!
+        Me.Line106.Left = 5.791646!
+        Me.Line106.LineWeight = 0.0!
+        Me.Line106.Name = "Line106"
+        Me.Line106.Tag = ""
+        Me.Line106.Top = 6.833333!
+        Me.Line106.Width = 2.208343!
+        Me.Line106.X1 = 5.791646!
+        Me.Line106.X2 = 7.999989!
+        Me.Line106.Y1 = 6.833333!
+        Me.Line106.Y2 = 6.833333!
+        '
+        'Line107
+        '
+        Me.Line107.Height = 0.0!
+        Me.Line107.Left = 4.249979!
+        Me.Line107.LineWeight = 0.0!
+        Me.Line107.Name = "Line107"
+        Me.Line107.Tag = ""
+        Me.Line107.Top = 6.875!
+        Me.Line107.Width = 3.75001!
+        Me.Line107.X1 = 4.249979!
+        Me.Line107.X2 = 7.999989!
+        Me.Line107.Y1 = 6.875!
+        Me.Line107.Y2 = 6.875!
+        '
+        'Label110
+        '
+        Me.Label110.Height = 0.125!
+        Me.Label110.HyperLink = Nothing
+        Me.Label110.Left = 4.291646!
+        Me.Label110.Name = "Label110"
+        Me.Label110.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label110.Tag = ""
+        Me.Label110.Text = "FECHA DE NACIMIENTO"
+        Me.Label110.Top = 7.125!
+        Me.Label110.Width = 2.388667!
+        '
+        'Line111
+        '
+        Me.Line111.Height = 0.0!
+        Me.Line111.Left = 4.249979!
+        Me.Line111.LineWeight = 0.0!
+        Me.Line111.Name = "Line111"
+        Me.Line111.Tag = ""
+        Me.Line111.Top = 7.125!
+        Me.Line111.Width = 3.75001!
+        Me.Line111.X1 = 4.249979!
+        Me.Line111.X2 = 7.999989!
+        Me.Line111.Y1 = 7.125!
+        Me.Line111.Y2 = 7.125!
+        '
+        'Line112
+        '
+        Me.Line112.Height = 0.25!
+        Me.Line112.Left = 6.874979!
+        Me.Line112.LineWeight = 0.0!
+        Me.Line112.Name = "Line112"
+        Me.Line112.Tag = ""
+        Me.Line112.Top = 7.125!
+        Me.Line112.Width = 0.0!
+        Me.Line112.X1 = 6.874979!
+        Me.Line112.X2 = 6.874979!
+        Me.Line112.Y1 = 7.125!
+        Me.Line112.Y2 = 7.375!
+        '
+        'Line113
+        '
+        Me.Line113.Height = 0.0!
+        Me.Line113.Left = 4.249979!
+        Me.Line113.LineWeight = 0.0!
+        Me.Line113.Name = "Line113"
+        Me.Line113.Tag = ""
+        Me.Line113.Top = 7.375!
+        Me.Line113.Width = 3.75001!
+        Me.Line113.X1 = 4.249979!
+        Me.Line113.X2 = 7.999989!
+        Me.Line113.Y1 = 7.375!
+        Me.Line113.Y2 = 7.375!
+        '
+        'Line114
+        '
+        Me.Line114.Height = 0.0!
+        Me.Line114.Left = 4.249979!
+        Me.Line114.LineWeight = 0.0!
+        Me.Line114.Name = "Line114"
+        Me.Line114.Tag = ""
+        Me.Line114.Top = 7.625!
+        Me.Line114.Width = 3.75001!
+        Me.Line114.X1 = 4.249979!
+        Me.Line114.X2 = 7.999989!
+        Me.Line114.Y1 = 7.625!
+        Me.Line114.Y2 = 7.625!
+        '
+        'Line115
+        '
+        Me.Line115.Height = 0.0!
+        Me.Line115.Left = 4.249979!
+        Me.Line115.LineWeight = 0.0!
+        Me.Line115.Name = "Line115"
+        Me.Line115.Tag = ""
+        Me.Line115.Top = 7.875!
+        Me.Line115.Width = 3.75001!
+        Me.Line115.X1 = 4.249979!
+        Me.Line115.X2 = 7.999989!
+        Me.Line115.Y1 = 7.875!
+        Me.Line115.Y2 = 7.875!
+        '
+        'Line116
+        '
+        Me.Line116.Height = 0.0!
+        Me.Line116.Left = 4.249979!
+        Me.Line116.LineWeight = 0.0!
+        Me.Line116.Name = "Line116"
+        Me.Line116.Tag = ""
+        Me.Line116.Top = 8.125!
+        Me.Line116.Width = 3.75001!
+        Me.Line116.X1 = 4.249979!
+        Me.Line116.X2 = 7.999989!
+        Me.Line116.Y1 = 8.125!
+        Me.Line116.Y2 = 8.125!
+        '
+        'Line117
+        '
+        Me.Line117.Height = 0.0!
+        Me.Line117.Left = 4.249979!
+        Me.Line117.LineWeight = 0.0!
+        Me.Line117.Name = "Line117"
+        Me.Line117.Tag = ""
+        Me.Line117.Top = 8.375!
+        Me.Line117.Width = 3.75001!
+        Me.Line117.X1 = 4.249979!
+        Me.Line117.X2 = 7.999989!
+        Me.Line117.Y1 = 8.375!
+        Me.Line117.Y2 = 8.375!
+        '
+        'Line118
+        '
+        Me.Line118.Height = 0.25!
+        Me.Line118.Left = 6.874979!
+        Me.Line118.LineWeight = 0.0!
+        Me.Line118.Name = "Line118"
+        Me.Line118.Tag = ""
+        Me.Line118.Top = 8.125!
+        Me.Line118.Width = 0.0!
+        Me.Line118.X1 = 6.874979!
+        Me.Line118.X2 = 6.874979!
+        Me.Line118.Y1 = 8.125!
+        Me.Line118.Y2 = 8.375!
+        '
+        'Line119
+        '
+        Me.Line119.Height = 0.25!
+        Me.Line119.Left = 6.874979!
+        Me.Line119.LineWeight = 0.0!
+        Me.Line119.Name = "Line119"
+        Me.Line119.Tag = ""
+        Me.Line119.Top = 7.875!
+        Me.Line119.Width = 0.0!
+        Me.Line119.X1 = 6.874979!
+        Me.Line119.X2 = 6.874979!
+        Me.Line119.Y1 = 7.875!
+        Me.Line119.Y2 = 8.125!
+        '
+        'Label120
+        '
+        Me.Label120.Height = 0.125!
+        Me.Label120.HyperLink = Nothing
+        Me.Label120.Left = 6.916646!
+        Me.Label120.Name = "Label120"
+        Me.Label120.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label120.Tag = ""
+        Me.Label120.Text = "NUMERO DE TELEFONO"
+        Me.Label120.Top = 7.125!
+        Me.Label120.Width = 1.083342!
+        '
+        'Label121
+        '
+        Me.Label121.Height = 0.125!
+        Me.Label121.HyperLink = Nothing
+        Me.Label121.Left = 4.291646!
+        Me.Label121.Name = "Label121"
+        Me.Label121.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label121.Tag = ""
+        Me.Label121.Text = "DIRECCION: CALLE"
+        Me.Label121.Top = 7.375!
+        Me.Label121.Width = 0.9720001!
+        '
+        'Label122
+        '
+        Me.Label122.Height = 0.125!
+        Me.Label122.HyperLink = Nothing
+        Me.Label122.Left = 4.291646!
+        Me.Label122.Name = "Label122"
+        Me.Label122.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label122.Tag = ""
+        Me.Label122.Text = "CIUDAD"
+        Me.Label122.Top = 7.625!
+        Me.Label122.Width = 0.9720001!
+        '
+        'Label123
+        '
+        Me.Label123.Height = 0.125!
+        Me.Label123.HyperLink = Nothing
+        Me.Label123.Left = 6.916646!
+        Me.Label123.Name = "Label123"
+        Me.Label123.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label123.Tag = ""
+        Me.Label123.Text = "ESTADO"
+        Me.Label123.Top = 7.625!
+        Me.Label123.Width = 0.3886668!
+        '
+        'Label124
+        '
+        Me.Label124.Height = 0.125!
+        Me.Label124.HyperLink = Nothing
+        Me.Label124.Left = 7.374982!
+        Me.Label124.Name = "Label124"
+        Me.Label124.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label124.Tag = ""
+        Me.Label124.Text = "CODIGO POSTAL"
+        Me.Label124.Top = 7.625!
+        Me.Label124.Width = 0.6390098!
+        '
+        'Label125
+        '
+        Me.Label125.Height = 0.125!
+        Me.Label125.HyperLink = Nothing
+        Me.Label125.Left = 4.291646!
+        Me.Label125.Name = "Label125"
+        Me.Label125.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label125.Tag = ""
+        Me.Label125.Text = "FIRMA"
+        Me.Label125.Top = 7.875!
+        Me.Label125.Width = 0.9720001!
+        '
+        'Label126
+        '
+        Me.Label126.Height = 0.125!
+        Me.Label126.HyperLink = Nothing
+        Me.Label126.Left = 4.291646!
+        Me.Label126.Name = "Label126"
+        Me.Label126.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label126.Tag = ""
+        Me.Label126.Text = "NOMBRE DE LA PERSONA QUE COMPLETA ESTE FORMULARIO"
+        Me.Label126.Top = 8.125!
+        Me.Label126.Width = 2.513667!
+        '
+        'Label127
+        '
+        Me.Label127.Height = 0.125!
+        Me.Label127.HyperLink = Nothing
+        Me.Label127.Left = 6.916646!
+        Me.Label127.Name = "Label127"
+        Me.Label127.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label127.Tag = ""
+        Me.Label127.Text = "FECHA"
+        Me.Label127.Top = 7.875!
+        Me.Label127.Width = 0.9720001!
+        '
+        'Label128
+        '
+        Me.Label128.Height = 0.125!
+        Me.Label128.HyperLink = Nothing
+        Me.Label128.Left = 6.916646!
+        Me.Label128.Name = "Label128"
+        Me.Label128.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label128.Tag = ""
+        Me.Label128.Text = "NUMERO DE TELEFONO"
+        Me.Label128.Top = 8.125!
+        Me.Label128.Width = 1.097342!
+        '
+        'Label131
+        '
+        Me.Label131.Height = 0.625!
+        Me.Label131.HyperLink = Nothing
+        Me.Label131.Left = 4.416646!
+        Me.Label131.Name = "Label131"
+        Me.Label131.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label131.Tag = ""
+        Me.Label131.Text = resources.GetString("Label131.Text")
+        Me.Label131.Top = 8.416667!
+        Me.Label131.Width = 3.597343!
+        '
+        'Label132
+        '
+        Me.Label132.Height = 0.125!
+        Me.Label132.HyperLink = Nothing
+        Me.Label132.Left = 4.291646!
+        Me.Label132.Name = "Label132"
+        Me.Label132.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label132.Tag = ""
+        Me.Label132.Text = "NOMBRE"
+        Me.Label132.Top = 9.083333!
+        Me.Label132.Width = 0.9720001!
+        '
+        'Line133
+        '
+        Me.Line133.Height = 0.0!
+        Me.Line133.Left = 4.249979!
+        Me.Line133.LineWeight = 0.0!
+        Me.Line133.Name = "Line133"
+        Me.Line133.Tag = ""
+        Me.Line133.Top = 9.083333!
+        Me.Line133.Width = 3.75001!
+        Me.Line133.X1 = 4.249979!
+        Me.Line133.X2 = 7.999989!
+        Me.Line133.Y1 = 9.083333!
+        Me.Line133.Y2 = 9.083333!
+        '
+        'Line134
+        '
+        Me.Line134.Height = 0.25!
+        Me.Line134.Left = 6.874979!
+        Me.Line134.LineWeight = 0.0!
+        Me.Line134.Name = "Line134"
+        Me.Line134.Tag = ""
+        Me.Line134.Top = 9.083333!
+        Me.Line134.Width = 0.0!
+        Me.Line134.X1 = 6.874979!
+        Me.Line134.X2 = 6.874979!
+        Me.Line134.Y1 = 9.083333!
+        Me.Line134.Y2 = 9.333333!
+        '
+        'Line135
+        '
+        Me.Line135.Height = 0.0!
+        Me.Line135.Left = 4.249979!
+        Me.Line135.LineWeight = 0.0!
+        Me.Line135.Name = "Line135"
+        Me.Line135.Tag = ""
+        Me.Line135.Top = 9.333333!
+        Me.Line135.Width = 3.75001!
+        Me.Line135.X1 = 4.249979!
+        Me.Line135.X2 = 7.999989!
+        Me.Line135.Y1 = 9.333333!
+        Me.Line135.Y2 = 9.333333!
+        '
+        'Line136
+        '
+        Me.Line136.Height = 0.0!
+        Me.Line136.Left = 4.249979!
+        Me.Line136.LineWeight = 0.0!
+        Me.Line136.Name = "Line136"
+        Me.Line136.Tag = ""
+        Me.Line136.Top = 9.583333!
+        Me.Line136.Width = 3.75001!
+        Me.Line136.X1 = 4.249979!
+        Me.Line136.X2 = 7.999989!
+        Me.Line136.Y1 = 9.583333!
+        Me.Line136.Y2 = 9.583333!
+        '
+        'Label137
+        '
+        Me.Label137.Height = 0.125!
+        Me.Label137.HyperLink = Nothing
+        Me.Label137.Left = 6.916646!
+        Me.Label137.Name = "Label137"
+        Me.Label137.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label137.Tag = ""
+        Me.Label137.Text = "NUMERO DE TELEFONO"
+        Me.Label137.Top = 9.083333!
+        Me.Label137.Width = 1.083342!
+        '
+        'Label138
+        '
+        Me.Label138.Height = 0.125!
+        Me.Label138.HyperLink = Nothing
+        Me.Label138.Left = 4.291646!
+        Me.Label138.Name = "Label138"
+        Me.Label138.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label138.Tag = ""
+        Me.Label138.Text = "DIRECCION: CALLE"
+        Me.Label138.Top = 9.333333!
+        Me.Label138.Width = 0.9720001!
+        '
+        'Label139
+        '
+        Me.Label139.Height = 0.125!
+        Me.Label139.HyperLink = Nothing
+        Me.Label139.Left = 4.291646!
+        Me.Label139.Name = "Label139"
+        Me.Label139.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label139.Tag = ""
+        Me.Label139.Text = "CIUDAD"
+        Me.Label139.Top = 9.583333!
+        Me.Label139.Width = 0.9720001!
+        '
+        'Label140
+        '
+        Me.Label140.Height = 0.125!
+        Me.Label140.HyperLink = Nothing
+        Me.Label140.Left = 6.916646!
+        Me.Label140.Name = "Label140"
+        Me.Label140.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label140.Tag = ""
+        Me.Label140.Text = "ESTADO"
+        Me.Label140.Top = 9.583333!
+        Me.Label140.Width = 0.3886668!
+        '
+        'Label141
+        '
+        Me.Label141.Height = 0.125!
+        Me.Label141.HyperLink = Nothing
+        Me.Label141.Left = 7.374982!
+        Me.Label141.Name = "Label141"
+        Me.Label141.Style = "color: Black; font-size: 5pt; font-weight: normal; text-align: left"
+        Me.Label141.Tag = ""
+        Me.Label141.Text = "CODIGO POSTAL"
+        Me.Label141.Top = 9.583333!
+        Me.Label141.Width = 0.6250098!
+        '
+        'Line142
+        '
+        Me.Line142.Height = 0.0!
+        Me.Line142.Left = 4.249979!
+        Me.Line142.LineWeight = 0.0!
+        Me.Line142.Name = "Line142"
+        Me.Line142.Tag = ""
+        Me.Line142.Top = 9.833333!
+        Me.Line142.Width = 3.75001!
+        Me.Line142.X1 = 4.249979!
+        Me.Line142.X2 = 7.999989!
+        Me.Line142.Y1 = 9.833333!
+        Me.Line142.Y2 = 9.833333!
+        '
+        'txtHearingAddress1
+        '
+        Me.txtHearingAddress1.CanGrow = False
+        Me.txtHearingAddress1.DataField = "HearingAddress1"
+        Me.txtHearingAddress1.Height = 0.1666667!
+        Me.txtHearingAddress1.Left = 4.499979!
+        Me.txtHearingAddress1.Name = "txtHearingAddress1"
+        Me.txtHearingAddress1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtHearingAddress1.Tag = ""
+        Me.txtHearingAddress1.Text = "HearingAddress1"
+        Me.txtHearingAddress1.Top = 1.0!
+        Me.txtHearingAddress1.Width = 3.51401!
+        '
+        'txtHearingAddress2
+        '
+        Me.txtHearingAddress2.CanGrow = False
+        Me.txtHearingAddress2.DataField = "HearingAddress2"
+        Me.txtHearingAddress2.Height = 0.1666667!
+        Me.txtHearingAddress2.Left = 4.499979!
+        Me.txtHearingAddress2.Name = "txtHearingAddress2"
+        Me.txtHearingAddress2.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtHearingAddress2.Tag = ""
+        Me.txtHearingAddress2.Text = "HearingAddress2"
+        Me.txtHearingAddress2.Top = 1.166667!
+        Me.txtHearingAddress2.Width = 3.50001!
+        '
+        'txtHearingCityStateZipCode
+        '
+        Me.txtHearingCityStateZipCode.CanGrow = False
+        Me.txtHearingCityStateZipCode.DataField = "HearingCityStateZipCode"
+        Me.txtHearingCityStateZipCode.Height = 0.1666667!
+        Me.txtHearingCityStateZipCode.Left = 4.499979!
+        Me.txtHearingCityStateZipCode.Name = "txtHearingCityStateZipCode"
+        Me.txtHearingCityStateZipCode.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtHearingCityStateZipCode.Tag = ""
+        Me.txtHearingCityStateZipCode.Text = "=FixCityStateZip([HearingCity],[HearingState],[HearingZipCode])"
+        Me.txtHearingCityStateZipCode.Top = 1.333333!
+        Me.txtHearingCityStateZipCode.Width = 3.50001!
+        '
+        'txtLocalLegalAidAddress1
+        '
+        Me.txtLocalLegalAidAddress1.CanGrow = False
+        Me.txtLocalLegalAidAddress1.DataField = "LocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Height = 0.1666667!
+        Me.txtLocalLegalAidAddress1.Left = 4.499979!
+        Me.txtLocalLegalAidAddress1.Name = "txtLocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtLocalLegalAidAddress1.Tag = ""
+        Me.txtLocalLegalAidAddress1.Text = "LocalLegalAidAddress1"
+        Me.txtLocalLegalAidAddress1.Top = 3.0!
+        Me.txtLocalLegalAidAddress1.Width = 3.51401!
+        '
+        'txtLocalLegalAidAddress
+        '
+        Me.txtLocalLegalAidAddress.CanGrow = False
+        Me.txtLocalLegalAidAddress.DataField = "LocalLegalAidAddress2"
+        Me.txtLocalLegalAidAddress.Height = 0.1666667!
+        Me.txtLocalLegalAidAddress.Left = 4.499979!
+        Me.txtLocalLegalAidAddress.Name = "txtLocalLegalAidAddress"
+        Me.txtLocalLegalAidAddress.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtLocalLegalAidAddress.Tag = ""
+        Me.txtLocalLegalAidAddress.Text = "LocalLegalAidAddress2"
+        Me.txtLocalLegalAidAddress.Top = 3.166667!
+        Me.txtLocalLegalAidAddress.Width = 3.50001!
+        '
+        'txtLocalLegalAidCityStateZipCode
+        '
+        Me.txtLocalLegalAidCityStateZipCode.CanGrow = False
+        Me.txtLocalLegalAidCityStateZipCode.DataField = "LocalLegalAidCityStateZipCode"
+        Me.txtLocalLegalAidCityStateZipCode.Height = 0.1666667!
+        Me.txtLocalLegalAidCityStateZipCode.Left = 4.499979!
+        Me.txtLocalLegalAidCityStateZipCode.Name = "txtLocalLegalAidCityStateZipCode"
+        Me.txtLocalLegalAidCityStateZipCode.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: normal; tex" &
+    "t-align: left"
+        Me.txtLocalLegalAidCityStateZipCode.Tag = ""
+        Me.txtLocalLegalAidCityStateZipCode.Text = "=FixCityStateZip([LocalLegalAidCity],[LocalLegalAidState],[LocalLegalAidZipCode])"
+        Me.txtLocalLegalAidCityStateZipCode.Top = 3.333333!
+        Me.txtLocalLegalAidCityStateZipCode.Width = 3.50001!
+        '
+        'Label314
+        '
+        Me.Label314.Height = 0.125!
+        Me.Label314.HyperLink = Nothing
+        Me.Label314.Left = 0.0!
+        Me.Label314.Name = "Label314"
+        Me.Label314.Style = "color: Black; font-size: 6pt; font-weight: bold; text-align: left"
+        Me.Label314.Tag = ""
+        Me.Label314.Text = "NA BACK 9"
+        Me.Label314.Top = 10.04167!
+        Me.Label314.Width = 0.4720001!
+        '
+        'Label28
+        '
+        Me.Label28.Height = 0.125!
+        Me.Label28.HyperLink = Nothing
+        Me.Label28.Left = 0.5000008!
+        Me.Label28.Name = "Label28"
+        Me.Label28.Style = "color: Black; font-size: 6pt; font-weight: normal; text-align: left"
+        Me.Label28.Tag = ""
+        Me.Label28.Text = "(REPLACES NA BACK 8 AND EP 5) REQUIRED FORM - NO SUBSTITUTE PERMITTED"
+        Me.Label28.Top = 10.04167!
+        Me.Label28.Width = 3.597!
+        '
+        'Label39
+        '
+        Me.Label39.Height = 0.1666667!
+        Me.Label39.HyperLink = Nothing
+        Me.Label39.Left = 0.0!
+        Me.Label39.Name = "Label39"
+        Me.Label39.Style = "color: Black; font-size: 8pt; font-style: italic; font-weight: bold; text-align: " &
+    "left; text-decoration: underline"
+        Me.Label39.Tag = ""
+        Me.Label39.Text = "(Welfare to Work):"
+        Me.Label39.Top = 4.25!
+        Me.Label39.Width = 4.138668!
+        '
+        'Label40
+        '
+        Me.Label40.Height = 0.2083333!
+        Me.Label40.HyperLink = Nothing
+        Me.Label40.Left = 4.249979!
+        Me.Label40.Name = "Label40"
+        Me.Label40.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label40.Tag = ""
+        Me.Label40.Text = "*TDD: aparato de telecomunicaciones para las personas sordas"
+        Me.Label40.Top = 9.958333!
+        Me.Label40.Width = 3.764009!
+        '
+        'CheckBox1
+        '
+        Me.CheckBox1.Height = 0.1667!
+        Me.CheckBox1.Left = 0.04170007!
+        Me.CheckBox1.Name = "CheckBox1"
+        Me.CheckBox1.Style = ""
+        Me.CheckBox1.Text = "CheckBox1"
+        Me.CheckBox1.Top = 3.63!
+        Me.CheckBox1.Width = 0.1526001!
+        '
+        'CheckBox2
+        '
+        Me.CheckBox2.Height = 0.1667!
+        Me.CheckBox2.Left = 1.28!
+        Me.CheckBox2.Name = "CheckBox2"
+        Me.CheckBox2.Style = ""
+        Me.CheckBox2.Text = "CheckBox1"
+        Me.CheckBox2.Top = 3.63!
+        Me.CheckBox2.Width = 0.1526001!
+        '
+        'CheckBox3
+        '
+        Me.CheckBox3.Height = 0.1667!
+        Me.CheckBox3.Left = 2.862!
+        Me.CheckBox3.Name = "CheckBox3"
+        Me.CheckBox3.Style = ""
+        Me.CheckBox3.Text = "CheckBox1"
+        Me.CheckBox3.Top = 3.625!
+        Me.CheckBox3.Width = 0.1526001!
+        '
+        'CheckBox4
+        '
+        Me.CheckBox4.Height = 0.1667!
+        Me.CheckBox4.Left = 5.72998!
+        Me.CheckBox4.Name = "CheckBox4"
+        Me.CheckBox4.Style = ""
+        Me.CheckBox4.Text = "CheckBox1"
+        Me.CheckBox4.Top = 4.58!
+        Me.CheckBox4.Width = 0.1526001!
+        '
+        'CheckBox5
+        '
+        Me.CheckBox5.Height = 0.1667!
+        Me.CheckBox5.Left = 4.22998!
+        Me.CheckBox5.Name = "CheckBox5"
+        Me.CheckBox5.Style = ""
+        Me.CheckBox5.Text = "CheckBox1"
+        Me.CheckBox5.Top = 4.583001!
+        Me.CheckBox5.Width = 0.1526001!
+        '
+        'CheckBox6
+        '
+        Me.CheckBox6.Height = 0.1667!
+        Me.CheckBox6.Left = 7.269983!
+        Me.CheckBox6.Name = "CheckBox6"
+        Me.CheckBox6.Style = ""
+        Me.CheckBox6.Text = "CheckBox1"
+        Me.CheckBox6.Top = 4.578!
+        Me.CheckBox6.Width = 0.1526001!
+        '
+        'CheckBox7
+        '
+        Me.CheckBox7.Height = 0.1667!
+        Me.CheckBox7.Left = 4.22998!
+        Me.CheckBox7.Name = "CheckBox7"
+        Me.CheckBox7.Style = ""
+        Me.CheckBox7.Text = "CheckBox1"
+        Me.CheckBox7.Top = 4.79!
+        Me.CheckBox7.Width = 0.1526001!
+        '
+        'CheckBox8
+        '
+        Me.CheckBox8.Height = 0.1667!
+        Me.CheckBox8.Left = 4.22998!
+        Me.CheckBox8.Name = "CheckBox8"
+        Me.CheckBox8.Style = ""
+        Me.CheckBox8.Text = "CheckBox1"
+        Me.CheckBox8.Top = 6.23!
+        Me.CheckBox8.Width = 0.1526001!
+        '
+        'CheckBox9
+        '
+        Me.CheckBox9.Height = 0.1667!
+        Me.CheckBox9.Left = 4.22998!
+        Me.CheckBox9.Name = "CheckBox9"
+        Me.CheckBox9.Style = ""
+        Me.CheckBox9.Text = "CheckBox1"
+        Me.CheckBox9.Top = 6.043!
+        Me.CheckBox9.Width = 0.1526001!
+        '
+        'CheckBox10
+        '
+        Me.CheckBox10.Height = 0.1667!
+        Me.CheckBox10.Left = 4.22998!
+        Me.CheckBox10.Name = "CheckBox10"
+        Me.CheckBox10.Style = ""
+        Me.CheckBox10.Text = "CheckBox1"
+        Me.CheckBox10.Top = 8.41!
+        Me.CheckBox10.Width = 0.1526001!
+        '
+        'GroupHeader2
+        '
+        Me.GroupHeader2.CanGrow = False
+        Me.GroupHeader2.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label268, Me.Label269})
+        Me.GroupHeader2.Height = 0.3333333!
+        Me.GroupHeader2.KeepTogether = True
+        Me.GroupHeader2.Name = "GroupHeader2"
+        '
+        'Label268
+        '
+        Me.Label268.Height = 0.3333333!
+        Me.Label268.HyperLink = Nothing
+        Me.Label268.Left = 0.0!
+        Me.Label268.Name = "Label268"
+        Me.Label268.Style = "color: Black; font-size: 20pt; font-weight: bold; text-align: left"
+        Me.Label268.Tag = ""
+        Me.Label268.Text = "NOTIFICACION DE ACCIÓN"
+        Me.Label268.Top = 0.0!
+        Me.Label268.Width = 3.916667!
+        '
+        'Label269
+        '
+        Me.Label269.Height = 0.2083333!
+        Me.Label269.HyperLink = Nothing
+        Me.Label269.Left = 4.68!
+        Me.Label269.Name = "Label269"
+        Me.Label269.Style = "color: Black; font-family: Times New Roman; font-weight: bold; text-align: right"
+        Me.Label269.Tag = ""
+        Me.Label269.Text = "CALWORKS Cuidado Infantil - STAGE 1"
+        Me.Label269.Top = 0.0!
+        Me.Label269.Width = 3.208333!
+        '
+        'GroupFooter2
+        '
+        Me.GroupFooter2.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label46, Me.Text48, Me.Line2, Me.Line1})
+        Me.GroupFooter2.Height = 0.2503333!
+        Me.GroupFooter2.Name = "GroupFooter2"
+        '
+        'Label46
+        '
+        Me.Label46.Height = 0.2083333!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 0.083!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: left" &
+    "; ddo-char-set: 1"
+        Me.Label46.Tag = ""
+        Me.Label46.Text = "ST1-13" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label46.Top = 0.042!
+        Me.Label46.Width = 0.6666667!
+        '
+        'Text48
+        '
+        Me.Text48.Height = 0.2083333!
+        Me.Text48.Left = 5.281!
+        Me.Text48.Name = "Text48"
+        Me.Text48.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: righ" &
+    "t; ddo-char-set: 1"
+        Me.Text48.Tag = ""
+        Me.Text48.Text = "1/14/1999"
+        Me.Text48.Top = 0.042!
+        Me.Text48.Width = 2.688334!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 0.0!
+        Me.Line2.LineWeight = 0.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Tag = ""
+        Me.Line2.Top = 0.0!
+        Me.Line2.Width = 8.0!
+        Me.Line2.X1 = 0.0!
+        Me.Line2.X2 = 8.0!
+        Me.Line2.Y1 = 0.0!
+        Me.Line2.Y2 = 0.0!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.0!
+        Me.Line1.Left = 0.0!
+        Me.Line1.LineWeight = 0.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Tag = ""
+        Me.Line1.Top = 0.04!
+        Me.Line1.Width = 8.0!
+        Me.Line1.X1 = 0.0!
+        Me.Line1.X2 = 8.0!
+        Me.Line1.Y1 = 0.04!
+        Me.Line1.Y2 = 0.04!
+        '
+        'FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST113
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\jdoe\Documents\CARERep" &
+    "ort2000(5.18).mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptFamilyNOA_ELRATIA_ST113]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Bottom = 0.4!
+        Me.PageSettings.Margins.Left = 0.25!
+        Me.PageSettings.Margins.Right = 0.25!
+        Me.PageSettings.Margins.Top = 0.4!
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 8.0!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.GroupHeader1)
+        Me.Sections.Add(Me.GroupHeader2)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.GroupFooter2)
+        Me.Sections.Add(Me.GroupFooter1)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-si" &
+            "ze: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.Label275, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyCityStateZip, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgency, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSpecialist, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPrimaryParentName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNOADate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label281, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label287, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label296, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label289, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label294, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label244, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label279, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label283, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label291, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label293, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtOtherDescription, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label301, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label302, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label303, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtForwardedDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label304, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtForwardedAgency, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAgencyPhoneNumber, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label305, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label306, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtOverAgeLimitChildName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtOverAgeLimitChildAge, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label308, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNoInformationDescription, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCounty, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text281, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text282, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text283, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Comments, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label109, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label311, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label313, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label66, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label73, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label74, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label75, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label76, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label78, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label79, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label82, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label85, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label87, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label89, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label91, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label93, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label102, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label104, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label105, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label110, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label120, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label121, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label123, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label124, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label125, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label126, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label127, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label128, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label131, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label132, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label137, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label138, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label139, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label140, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label141, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingAddress2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtHearingCityStateZipCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidAddress1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLocalLegalAidCityStateZipCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label314, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CheckBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label268, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label269, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+End Class

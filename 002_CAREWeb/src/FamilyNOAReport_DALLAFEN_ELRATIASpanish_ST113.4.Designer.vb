@@ -1,0 +1,4 @@
+Partial Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST113
+	Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

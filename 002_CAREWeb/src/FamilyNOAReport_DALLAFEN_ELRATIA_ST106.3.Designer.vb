@@ -1,0 +1,52 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST106
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents Header1 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Footer1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Header2 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Footer2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label368 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProviderName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label0 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label150 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label346 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label347 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProviderAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label349 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProviderCity As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label351 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtProviderZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label354 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label356 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label358 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyCity As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label360 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label363 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label365 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label367 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label390 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label391 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label395 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyRepresentative As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label398 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtParticipantName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label510 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text511 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label512 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label515 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label406 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label66 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label67 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblDaysHours As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblPaymentRate As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label500 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label501 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label502 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

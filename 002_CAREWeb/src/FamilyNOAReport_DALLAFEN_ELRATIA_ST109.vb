@@ -1,0 +1,403 @@
+Imports GrapeCity.ActiveReports
+
+''' <summary>
+''' Designer-generated. Layout and data source are set in InitializeComponent, so change controls
+''' through the ActiveReports Designer, which rewrites that procedure.
+''' </summary>
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST109
+    Inherits GrapeCity.ActiveReports.SectionReport
+    ''' <summary>
+    ''' The page header repeats on every page, so the date, address block and greeting print again
+    ''' above each page of provider rows.
+    ''' </summary>
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    ''' <summary>
+    ''' Detail1 prints one numbered provider row per query record. It cannot grow and is kept
+    ''' together, so a long name does not enlarge the row.
+    ''' </summary>
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter1 As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+
+    ''' <summary>
+    ''' InitializeComponent must run before the report does, because it creates every section and
+    ''' control.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource2 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FamilyNOAReport_DALLAFEN_ELRATIA_ST109))
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Line493 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label500 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label501 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label522 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text523 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text524 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text525 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text526 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.Line495 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label504 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text505 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line506 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Text507 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label508 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line509 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label510 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line511 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.PageFooter1 = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        CType(Me.Label500, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label501, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label522, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text523, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text524, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text525, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text526, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label504, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text505, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text507, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label508, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label510, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line493, Me.Label500, Me.Label501, Me.Label522, Me.Text523, Me.Text524, Me.Text525, Me.Text526})
+        Me.PageHeader.Height = 2.791667!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Line493
+        '
+        Me.Line493.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line493.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line493.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line493.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line493.Height = 0.0!
+        Me.Line493.Left = 0.6458333!
+        Me.Line493.LineWeight = 0!
+        Me.Line493.Name = "Line493"
+        Me.Line493.Tag = ""
+        Me.Line493.Top = 2.6875!
+        Me.Line493.Width = 2.208334!
+        Me.Line493.X1 = 0.6458333!
+        Me.Line493.X2 = 2.854167!
+        Me.Line493.Y1 = 2.6875!
+        Me.Line493.Y2 = 2.6875!
+        '
+        'Label500
+        '
+        Me.Label500.Height = 0.15625!
+        Me.Label500.HyperLink = Nothing
+        Me.Label500.Left = 0.2291667!
+        Me.Label500.Name = "Label500"
+        Me.Label500.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left"
+        Me.Label500.Tag = ""
+        Me.Label500.Text = "RE: CalWORKs Stage 1 Referrals For Licensed Child Care"
+        Me.Label500.Top = 2.166667!
+        Me.Label500.Width = 4.166667!
+        '
+        'Label501
+        '
+        Me.Label501.Height = 0.1666667!
+        Me.Label501.HyperLink = Nothing
+        Me.Label501.Left = 0.2291667!
+        Me.Label501.Name = "Label501"
+        Me.Label501.Style = "color: Black; font-size: 9pt; font-weight: bold; text-align: left"
+        Me.Label501.Tag = ""
+        Me.Label501.Text = "Dear"
+        Me.Label501.Top = 2.5!
+        Me.Label501.Width = 0.375!
+        '
+        'Label522
+        '
+        Me.Label522.DataField = "NOADate"
+        Me.Label522.Height = 0.1666667!
+        Me.Label522.Left = 0.0!
+        Me.Label522.Name = "Label522"
+        Me.Label522.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: left"
+        Me.Label522.Tag = ""
+        Me.Label522.Text = "NOADate"
+        Me.Label522.Top = 0.6666667!
+        Me.Label522.Width = 0.6666667!
+        '
+        'Text523
+        '
+        Me.Text523.Height = 0.1666667!
+        Me.Text523.Left = 0.1875!
+        Me.Text523.Name = "Text523"
+        Me.Text523.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: left"
+        Me.Text523.Tag = ""
+        Me.Text523.Text = "=[Primaryfirstname] & "" "" & [PrimaryLastname] & "" "" & [CaseNumber]"
+        Me.Text523.Top = 1.166667!
+        Me.Text523.Width = 2.21875!
+        '
+        'Text524
+        '
+        Me.Text524.Height = 0.1666667!
+        Me.Text524.Left = 0.1875!
+        Me.Text524.Name = "Text524"
+        Me.Text524.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: left"
+        Me.Text524.Tag = ""
+        Me.Text524.Text = "=[Address1] & "" "" & [Address2]"
+        Me.Text524.Top = 1.34375!
+        Me.Text524.Width = 2.21875!
+        '
+        'Text525
+        '
+        Me.Text525.Height = 0.1666667!
+        Me.Text525.Left = 0.1875!
+        Me.Text525.Name = "Text525"
+        Me.Text525.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: left"
+        Me.Text525.Tag = ""
+        Me.Text525.Text = "=[City] & "" "" & [State] & "" "" & [ZipCode]"
+        Me.Text525.Top = 1.510417!
+        Me.Text525.Width = 2.21875!
+        '
+        'Text526
+        '
+        Me.Text526.Height = 0.1666667!
+        Me.Text526.Left = 0.6770833!
+        Me.Text526.Name = "Text526"
+        Me.Text526.Style = "background-color: White; color: Black; font-size: 9pt; font-weight: bold; text-" &
+    "align: left"
+        Me.Text526.Tag = ""
+        Me.Text526.Text = "=[Primaryfirstname] & "" "" & [PrimaryLastname]"
+        Me.Text526.Top = 2.5!
+        Me.Text526.Width = 2.21875!
+        '
+        'Detail1
+        '
+        Me.Detail1.BackColor = System.Drawing.Color.White
+        Me.Detail1.CanGrow = False
+        Me.Detail1.ColumnSpacing = 0.0!
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line495, Me.Label504, Me.Text505, Me.Line506, Me.Text507, Me.Label508, Me.Line509, Me.Label510, Me.Line511})
+        Me.Detail1.Height = 0.2916667!
+        Me.Detail1.KeepTogether = True
+        Me.Detail1.Name = "Detail1"
+        '
+        'Line495
+        '
+        Me.Line495.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line495.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line495.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line495.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line495.Height = 0.0!
+        Me.Line495.Left = 0.6666667!
+        Me.Line495.LineWeight = 0!
+        Me.Line495.Name = "Line495"
+        Me.Line495.Tag = ""
+        Me.Line495.Top = 0.2083333!
+        Me.Line495.Width = 2.5!
+        Me.Line495.X1 = 0.6666667!
+        Me.Line495.X2 = 3.166667!
+        Me.Line495.Y1 = 0.2083333!
+        Me.Line495.Y2 = 0.2083333!
+        '
+        'Label504
+        '
+        Me.Label504.DataField = "ProviderName"
+        Me.Label504.Height = 0.1979167!
+        Me.Label504.Left = 0.6666667!
+        Me.Label504.Name = "Label504"
+        Me.Label504.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.Label504.Tag = ""
+        Me.Label504.Text = "ProviderName"
+        Me.Label504.Top = 0.0!
+        Me.Label504.Width = 2.5!
+        '
+        'Text505
+        '
+        Me.Text505.Height = 0.1979167!
+        Me.Text505.Left = 0.2916667!
+        Me.Text505.Name = "Text505"
+        Me.Text505.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.Text505.Tag = ""
+        Me.Text505.Text = "=[CounterID] & ""."""
+        Me.Text505.Top = 0.0!
+        Me.Text505.Width = 0.2916667!
+        '
+        'Line506
+        '
+        Me.Line506.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line506.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line506.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line506.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line506.Height = 0.0!
+        Me.Line506.Left = 3.333333!
+        Me.Line506.LineWeight = 0!
+        Me.Line506.Name = "Line506"
+        Me.Line506.Tag = ""
+        Me.Line506.Top = 0.2083333!
+        Me.Line506.Width = 1.208334!
+        Me.Line506.X1 = 3.333333!
+        Me.Line506.X2 = 4.541667!
+        Me.Line506.Y1 = 0.2083333!
+        Me.Line506.Y2 = 0.2083333!
+        '
+        'Text507
+        '
+        Me.Text507.Height = 0.1979167!
+        Me.Text507.Left = 3.333333!
+        Me.Text507.Name = "Text507"
+        Me.Text507.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.Text507.Tag = ""
+        Me.Text507.Text = "=FormatField([PhoneNumber],""PhoneNumber"")"
+        Me.Text507.Top = 0.0!
+        Me.Text507.Width = 1.166667!
+        '
+        'Label508
+        '
+        Me.Label508.DataField = "ContactName"
+        Me.Label508.Height = 0.1979167!
+        Me.Label508.Left = 4.625!
+        Me.Label508.Name = "Label508"
+        Me.Label508.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.Label508.Tag = ""
+        Me.Label508.Text = "ContactName"
+        Me.Label508.Top = 0.0!
+        Me.Label508.Width = 1.958333!
+        '
+        'Line509
+        '
+        Me.Line509.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line509.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line509.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line509.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line509.Height = 0.0!
+        Me.Line509.Left = 4.708333!
+        Me.Line509.LineWeight = 0!
+        Me.Line509.Name = "Line509"
+        Me.Line509.Tag = ""
+        Me.Line509.Top = 0.2083333!
+        Me.Line509.Width = 1.875!
+        Me.Line509.X1 = 4.708333!
+        Me.Line509.X2 = 6.583333!
+        Me.Line509.Y1 = 0.2083333!
+        Me.Line509.Y2 = 0.2083333!
+        '
+        'Label510
+        '
+        Me.Label510.DataField = "VacancyDate"
+        Me.Label510.Height = 0.1979167!
+        Me.Label510.Left = 6.708333!
+        Me.Label510.Name = "Label510"
+        Me.Label510.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.Label510.Tag = ""
+        Me.Label510.Text = "VacancyDate"
+        Me.Label510.Top = 0.0!
+        Me.Label510.Width = 1.0!
+        '
+        'Line511
+        '
+        Me.Line511.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line511.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line511.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line511.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Line511.Height = 0.0!
+        Me.Line511.Left = 6.708333!
+        Me.Line511.LineWeight = 0!
+        Me.Line511.Name = "Line511"
+        Me.Line511.Tag = ""
+        Me.Line511.Top = 0.2083333!
+        Me.Line511.Width = 1.0!
+        Me.Line511.X1 = 6.708333!
+        Me.Line511.X2 = 7.708333!
+        Me.Line511.Y1 = 0.2083333!
+        Me.Line511.Y2 = 0.2083333!
+        '
+        'PageFooter1
+        '
+        Me.PageFooter1.Height = 0.25!
+        Me.PageFooter1.Name = "PageFooter1"
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.BackColor = System.Drawing.Color.White
+        Me.ReportHeader.CanGrow = False
+        Me.ReportHeader.Height = 0.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.BackColor = System.Drawing.Color.White
+        Me.ReportFooter.CanGrow = False
+        Me.ReportFooter.Height = 0.0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'DataFile
+        '
+        Me.MasterReport = False
+        OleDBDataSource2.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportUser\Documents\CAREReport" &
+    "2000(5.18).mdb"
+        OleDBDataSource2.SQL = "Select * from [qrptFamilyNOA_ELRATIA_ST109]"
+        Me.DataSource = OleDBDataSource2
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.PageFooter1)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-size:" &
+            " 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading" &
+            "2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.Label500, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label501, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label522, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text523, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text524, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text525, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text526, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label504, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text505, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text507, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label508, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label510, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Friend WithEvents Line495 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label504 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text505 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Line506 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Text507 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label508 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Line509 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label510 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Line511 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Friend WithEvents Line493 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label500 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label501 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label522 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text523 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text524 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text525 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text526 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents ImgLogo As GrapeCity.ActiveReports.SectionReportModel.Picture
+End Class

@@ -1,0 +1,17 @@
+Partial Class FamilyNOAReport_DALLAFEN_ELRATIA_ST110
+
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        MyBase.New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader1 As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter1 As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST114
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,81 @@
+Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST111
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+#Region "ActiveReports Designer generated code"
+
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line106 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line107 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label110 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line111 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line112 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line113 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line114 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line115 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line116 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line117 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line118 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line119 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label122 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label124 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label125 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label128 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label131 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label132 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line133 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line134 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line135 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line136 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label137 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label138 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label139 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label140 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label141 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line142 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtHearingAddress1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtHearingAddress2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtHearingCityStateZipCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtLocalLegalAidAddress1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtLocalLegalAidAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtLocalLegalAidCityStateZipCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label314 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents CheckBox1 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox2 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox3 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox4 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox5 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox6 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox7 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox8 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents CheckBox9 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line23 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line24 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents GroupHeader1 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Label34 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label22 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label43 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label51 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line53 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtEffectiveDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label244 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label266 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label271 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label273 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label275 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label277 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label279 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label281 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label283 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label289 As GrapeCity.ActiveReports.SectionReportModel.Label
+#End Region
+End Class

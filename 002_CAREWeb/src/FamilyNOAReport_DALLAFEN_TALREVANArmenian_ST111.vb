@@ -1,0 +1,79 @@
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST111
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents Label291 As Label
+    Friend WithEvents CheckBox10 As CheckBox
+    Friend WithEvents CheckBox11 As CheckBox
+    Friend WithEvents CheckBox12 As CheckBox
+    Friend WithEvents CheckBox13 As CheckBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents Label13 As Label
+    Friend WithEvents CheckBox14 As CheckBox
+    Friend WithEvents CheckBox15 As CheckBox
+    Friend WithEvents CheckBox16 As CheckBox
+    Friend WithEvents CheckBox17 As CheckBox
+    Friend WithEvents CheckBox18 As CheckBox
+    Friend WithEvents CheckBox19 As CheckBox
+    Friend WithEvents TextBox5 As TextBox
+    Friend WithEvents TextBox6 As TextBox
+    Friend WithEvents txtNoSpecialNeedsChildName As TextBox
+    Friend WithEvents TextBox8 As TextBox
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents TextBox10 As TextBox
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents Line16 As Line
+    Friend WithEvents Line18 As Line
+    Friend WithEvents Line19 As Line
+    Friend WithEvents Line20 As Line
+    Friend WithEvents Line21 As Line
+    Friend WithEvents txtNOAText As TextBox
+    Friend WithEvents txtOtherDescription As TextBox
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents Line1 As Line
+    Friend WithEvents Line2 As Line
+    Friend WithEvents Line4 As Line
+    Friend WithEvents Line6 As Line
+    Friend WithEvents Line8 As Line
+    Friend WithEvents Line10 As Line
+    Friend WithEvents Line12 As Line
+    Friend WithEvents Line14 As Line
+    Friend WithEvents GroupFooter3 As GroupFooter
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents TextBox16 As TextBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents TextBox19 As TextBox
+    Friend WithEvents TextBox20 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents Label44 As Label
+    Friend WithEvents Line3 As Line
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Line5 As Line
+    Friend WithEvents Label47 As Label
+    Friend WithEvents Line7 As Line
+    Friend WithEvents Label53 As Label
+    Friend WithEvents Line9 As Line
+    Friend WithEvents Label54 As Label
+    Friend WithEvents Line11 As Line
+    Friend WithEvents Label56 As Label
+    Friend WithEvents Line13 As Line
+    Friend WithEvents Label57 As Label
+    Friend WithEvents Line15 As Line
+    Friend WithEvents Label64 As Label
+    Friend WithEvents Line17 As Line
+    Friend WithEvents Label90 As Label
+    Friend WithEvents Line22 As Line
+    Friend WithEvents Line25 As Line
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST112
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

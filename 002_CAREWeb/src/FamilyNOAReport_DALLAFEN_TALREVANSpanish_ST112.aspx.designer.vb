@@ -1,0 +1,17 @@
+Option Strict On
+Option Explicit On
+
+
+Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST112
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+End Class

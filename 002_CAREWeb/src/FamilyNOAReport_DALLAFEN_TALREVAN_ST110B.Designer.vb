@@ -1,0 +1,900 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+		Dim ds as GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FamilyNOAReport_DALLAFEN_TALREVAN_ST110B))
+		Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+		Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+		Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+		Me.GroupHeader1 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+		Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+		Me.GroupHeader2 = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+		Me.GroupFooter2 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+		Me.Label305 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.txtSpecialistPhoneNumber = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtSpecialistExtension = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label256 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.txtNOADate_Top = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtFamilyAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtFamilyCityStateZip = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtCaseName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label299 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Text276 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label300 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label301 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label250 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Line306 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line308 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.txtAgencyPhone = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label310 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label311 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label312 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label313 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label314 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label501 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.txtFamilyName_Dear = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtEffectiveDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Line325 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Label326 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label327 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label331 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label332 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label333 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.txtSpecialistName_Call = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Line336 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line338 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Label340 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.txtAgencyAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtAgencyPhoneNumber = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtAgencyName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Line345 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line346 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line347 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line348 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Line349 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Label350 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label352 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label433 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Line353 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		Me.Label354 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label355 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label356 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		CType(Me.Label305, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtSpecialistPhoneNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtSpecialistExtension, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label256, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtNOADate_Top, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtFamilyAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtFamilyCityStateZip, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtCaseName, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label299, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Text276, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label300, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label301, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label250, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label310, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label311, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label312, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label313, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label314, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label501, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtFamilyName_Dear, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label326, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label327, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label331, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label332, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label333, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtSpecialistName_Call, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label340, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtAgencyPhoneNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtAgencyName, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label350, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label352, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label433, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label354, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label355, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label356, System.ComponentModel.ISupportInitialize).BeginInit()
+		' 
+		' PageHeader
+		' 
+		Me.PageHeader.BackColor = System.Drawing.Color.White
+		Me.PageHeader.Height = 0.0!
+		Me.PageHeader.Name = "PageHeader"
+		' 
+		' Detail1
+		' 
+		Me.Detail1.BackColor = System.Drawing.Color.White
+		Me.Detail1.CanGrow = False
+		Me.Detail1.Height = 0.0!
+		Me.Detail1.KeepTogether = True
+		Me.Detail1.Name = "Detail1"
+		' 
+		' PageFooter
+		' 
+		Me.PageFooter.BackColor = System.Drawing.Color.White
+		Me.PageFooter.Height = 0.0!
+		Me.PageFooter.Name = "PageFooter"
+		' 
+		' GroupHeader1
+		' 
+		Me.GroupHeader1.Height = 0.0!
+		Me.GroupHeader1.Name = "GroupHeader1"
+		' 
+		' GroupFooter1
+		' 
+		Me.GroupFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label305})
+		Me.GroupFooter1.Name = "GroupFooter1"
+		' 
+		' GroupHeader2
+		' 
+		Me.GroupHeader2.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtSpecialistPhoneNumber, Me.txtSpecialistExtension, Me.Label256, Me.txtNOADate_Top, Me.txtFamilyAddress, Me.txtFamilyCityStateZip, Me.txtCaseName, Me.Label299, Me.Text276, Me.Label300, Me.Label301, Me.Label250, Me.Line306, Me.Line308, Me.txtAgencyPhone, Me.Label310, Me.Label311, Me.Label312, Me.Label313, Me.Label314, Me.Label501, Me.txtFamilyName_Dear, Me.txtEffectiveDate, Me.Line325, Me.Label326, Me.Label327, Me.Label331, Me.Label332, Me.Label333, Me.txtSpecialistName_Call, Me.Line336, Me.Line338, Me.Label340, Me.txtAgencyAddress, Me.txtAgencyPhoneNumber, Me.txtAgencyName, Me.Line345, Me.Line346, Me.Line347, Me.Line348, Me.Line349, Me.Label350, Me.Label352, Me.Label433, Me.Line353, Me.Label354, Me.Label355, Me.Label356})
+		Me.GroupHeader2.Height = 7.041667F
+		Me.GroupHeader2.Name = "GroupHeader2"
+		' 
+		' GroupFooter2
+		' 
+		Me.GroupFooter2.Height = 0.0!
+		Me.GroupFooter2.Name = "GroupFooter2"
+		' 
+		' Label305
+		' 
+		Me.Label305.Height = 0.1666667F
+		Me.Label305.HyperLink = Nothing
+		Me.Label305.Left = 0.104F
+		Me.Label305.Name = "Label305"
+		Me.Label305.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+		Me.Label305.Tag = ""
+		Me.Label305.Text = "ST1-10B (5/10) (Confirmation of Receipt of Participant Request-Change)"
+		Me.Label305.Top = 0.0F
+		Me.Label305.Width = 5.166667F
+		' 
+		' txtSpecialistPhoneNumber
+		' 
+		Me.txtSpecialistPhoneNumber.DataField = "SpecialistNumber"
+		Me.txtSpecialistPhoneNumber.Height = 0.2083333F
+		Me.txtSpecialistPhoneNumber.Left = 4.03125F
+		Me.txtSpecialistPhoneNumber.Name = "txtSpecialistPhoneNumber"
+		Me.txtSpecialistPhoneNumber.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap"
+		Me.txtSpecialistPhoneNumber.Tag = ""
+		Me.txtSpecialistPhoneNumber.Text = "=FormatField([SpecialistPhone],""PhoneNumber"")"
+		Me.txtSpecialistPhoneNumber.Top = 4.645833F
+		Me.txtSpecialistPhoneNumber.Width = 1.520833F
+		' 
+		' txtSpecialistExtension
+		' 
+		Me.txtSpecialistExtension.DataField = "SpecialistExtension"
+		Me.txtSpecialistExtension.Height = 0.2083333F
+		Me.txtSpecialistExtension.Left = 5.09375F
+		Me.txtSpecialistExtension.Name = "txtSpecialistExtension"
+		Me.txtSpecialistExtension.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap"
+		Me.txtSpecialistExtension.Tag = ""
+		Me.txtSpecialistExtension.Text = "SpecialistExtension"
+		Me.txtSpecialistExtension.Top = 4.645833F
+		Me.txtSpecialistExtension.Width = 0.59375F
+		' 
+		' Label256
+		' 
+		Me.Label256.Height = 0.1666667F
+		Me.Label256.HyperLink = Nothing
+		Me.Label256.Left = 4.291667F
+		Me.Label256.Name = "Label256"
+		Me.Label256.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+		Me.Label256.Tag = ""
+		Me.Label256.Text = "[Date]"
+		Me.Label256.Top = 6.0625F
+		Me.Label256.Width = 1.520833F
+		' 
+		' txtNOADate_Top
+		' 
+		Me.txtNOADate_Top.DataField = "NOADate"
+		Me.txtNOADate_Top.Height = 0.2083333F
+		Me.txtNOADate_Top.Left = 0.375F
+		Me.txtNOADate_Top.Name = "txtNOADate_Top"
+		Me.txtNOADate_Top.OutputFormat = resources.GetString("txtNOADate_Top.OutputFormat")
+		Me.txtNOADate_Top.Style = "background-color: White; color: Black; font-weight: normal; text-align: left"
+		Me.txtNOADate_Top.Tag = ""
+		Me.txtNOADate_Top.Text = "NOADate"
+		Me.txtNOADate_Top.Top = 0.6041667F
+		Me.txtNOADate_Top.Width = 2.958333F
+		' 
+		' txtFamilyAddress
+		' 
+		Me.txtFamilyAddress.CanGrow = False
+		Me.txtFamilyAddress.DataField = "StreetAddress"
+		Me.txtFamilyAddress.Height = 0.2083333F
+		Me.txtFamilyAddress.Left = 0.375F
+		Me.txtFamilyAddress.Name = "txtFamilyAddress"
+		Me.txtFamilyAddress.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap; ddo-wrap-mode: nowrap"
+		Me.txtFamilyAddress.Tag = ""
+		Me.txtFamilyAddress.Text = "StreetAddress"
+		Me.txtFamilyAddress.Top = 1.104167F
+		Me.txtFamilyAddress.Width = 2.958333F
+		' 
+		' txtFamilyCityStateZip
+		' 
+		Me.txtFamilyCityStateZip.CanGrow = False
+		Me.txtFamilyCityStateZip.DataField = "FamilyCityStateZip"
+		Me.txtFamilyCityStateZip.Height = 0.2083333F
+		Me.txtFamilyCityStateZip.Left = 0.375F
+		Me.txtFamilyCityStateZip.Name = "txtFamilyCityStateZip"
+		Me.txtFamilyCityStateZip.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap; ddo-wrap-mode: nowrap"
+		Me.txtFamilyCityStateZip.Tag = ""
+		Me.txtFamilyCityStateZip.Text = "=([CityState]) & ""  "" & (FormatField([ZipCode],""ZipCode""))"
+		Me.txtFamilyCityStateZip.Top = 1.354167F
+		Me.txtFamilyCityStateZip.Width = 2.958333F
+		' 
+		' txtCaseName
+		' 
+		Me.txtCaseName.CanGrow = False
+		Me.txtCaseName.DataField = "CaseName"
+		Me.txtCaseName.Height = 0.2083333F
+		Me.txtCaseName.Left = 0.375F
+		Me.txtCaseName.Name = "txtCaseName"
+		Me.txtCaseName.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap"
+		Me.txtCaseName.Tag = ""
+		Me.txtCaseName.Text = "CaseName"
+		Me.txtCaseName.Top = 0.8541667F
+		Me.txtCaseName.Width = 2.958333F
+		' 
+		' Label299
+		' 
+		Me.Label299.Height = 0.2083333F
+		Me.Label299.HyperLink = Nothing
+		Me.Label299.Left = 0.375F
+		Me.Label299.Name = "Label299"
+		Me.Label299.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label299.Tag = ""
+		Me.Label299.Text = "Your request for CalWORKs Stage 1 Child Care services received on"
+		Me.Label299.Top = 2.604167F
+		Me.Label299.Width = 4.291667F
+		' 
+		' Text276
+		' 
+		Me.Text276.CanGrow = False
+		Me.Text276.DataField = "SpecialistName"
+		Me.Text276.Height = 0.2083333F
+		Me.Text276.Left = 0.3958333F
+		Me.Text276.Name = "Text276"
+		Me.Text276.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap; ddo-wrap-mode: nowrap"
+		Me.Text276.Tag = ""
+		Me.Text276.Text = "SpecialistName"
+		Me.Text276.Top = 5.854167F
+		Me.Text276.Width = 3.666667F
+		' 
+		' Label300
+		' 
+		Me.Label300.Height = 0.2083333F
+		Me.Label300.HyperLink = Nothing
+		Me.Label300.Left = 0.375F
+		Me.Label300.Name = "Label300"
+		Me.Label300.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label300.Tag = ""
+		Me.Label300.Text = "Thank you."
+		Me.Label300.Top = 5.229167F
+		Me.Label300.Width = 0.9166667F
+		' 
+		' Label301
+		' 
+		Me.Label301.Height = 0.2083333F
+		Me.Label301.HyperLink = Nothing
+		Me.Label301.Left = 0.375F
+		Me.Label301.Name = "Label301"
+		Me.Label301.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label301.Tag = ""
+		Me.Label301.Text = "Sincerely,"
+		Me.Label301.Top = 5.604167F
+		Me.Label301.Width = 0.9166667F
+		' 
+		' Label250
+		' 
+		Me.Label250.Height = 0.1666667F
+		Me.Label250.HyperLink = Nothing
+		Me.Label250.Left = 0.375F
+		Me.Label250.Name = "Label250"
+		Me.Label250.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; white-spac" & "e: nowrap"
+		Me.Label250.Tag = ""
+		Me.Label250.Text = "[Staff Name]"
+		Me.Label250.Top = 6.0625F
+		Me.Label250.Width = 3.665972F
+		' 
+		' Line306
+		' 
+		Me.Line306.Height = 0.0F
+		Me.Line306.Left = 0.375F
+		Me.Line306.LineWeight = 0F
+		Me.Line306.Name = "Line306"
+		Me.Line306.Tag = ""
+		Me.Line306.Top = 6.0625F
+		Me.Line306.Width = 3.665972F
+		Me.Line306.X1 = 0.375F
+		Me.Line306.X2 = 4.040972F
+		Me.Line306.Y1 = 6.0625F
+		Me.Line306.Y2 = 6.0625F
+		' 
+		' Line308
+		' 
+		Me.Line308.Height = 0.0F
+		Me.Line308.Left = 4.291667F
+		Me.Line308.LineWeight = 0F
+		Me.Line308.Name = "Line308"
+		Me.Line308.Tag = ""
+		Me.Line308.Top = 6.0625F
+		Me.Line308.Width = 1.520833F
+		Me.Line308.X1 = 4.291667F
+		Me.Line308.X2 = 5.8125F
+		Me.Line308.Y1 = 6.0625F
+		Me.Line308.Y2 = 6.0625F
+		' 
+		' txtAgencyPhone
+		' 
+		Me.txtAgencyPhone.CanGrow = False
+		Me.txtAgencyPhone.DataField = "NOADate"
+		Me.txtAgencyPhone.Height = 0.2083333F
+		Me.txtAgencyPhone.Left = 4.291334F
+		Me.txtAgencyPhone.Name = "txtAgencyPhone"
+		Me.txtAgencyPhone.OutputFormat = resources.GetString("txtAgencyPhone.OutputFormat")
+		Me.txtAgencyPhone.Style = "background-color: White; color: Black; font-weight: normal; text-align: center"
+		Me.txtAgencyPhone.Tag = ""
+		Me.txtAgencyPhone.Text = "NOADate"
+		Me.txtAgencyPhone.Top = 5.8335F
+		Me.txtAgencyPhone.Width = 1.520833F
+		' 
+		' Label310
+		' 
+		Me.Label310.Height = 0.21875F
+		Me.Label310.HyperLink = Nothing
+		Me.Label310.Left = 0.0F
+		Me.Label310.Name = "Label310"
+		Me.Label310.Style = "color: Black; font-size: 13pt; font-weight: bold; text-align: center"
+		Me.Label310.Tag = ""
+		Me.Label310.Text = "Confirmation of Receipt of Your CalWORKs Child Care Request-Change"
+		Me.Label310.Top = 0.0F
+		Me.Label310.Width = 6.919445F
+		' 
+		' Label311
+		' 
+		Me.Label311.Height = 0.2083333F
+		Me.Label311.HyperLink = Nothing
+		Me.Label311.Left = 3.375F
+		Me.Label311.Name = "Label311"
+		Me.Label311.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label311.Tag = ""
+		Me.Label311.Text = "[Date]"
+		Me.Label311.Top = 0.6041667F
+		Me.Label311.Width = 0.9166667F
+		' 
+		' Label312
+		' 
+		Me.Label312.Height = 0.2083333F
+		Me.Label312.HyperLink = Nothing
+		Me.Label312.Left = 3.375F
+		Me.Label312.Name = "Label312"
+		Me.Label312.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label312.Tag = ""
+		Me.Label312.Text = "[Case Name]"
+		Me.Label312.Top = 0.8541667F
+		Me.Label312.Width = 0.9166667F
+		' 
+		' Label313
+		' 
+		Me.Label313.Height = 0.2083333F
+		Me.Label313.HyperLink = Nothing
+		Me.Label313.Left = 3.375F
+		Me.Label313.Name = "Label313"
+		Me.Label313.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label313.Tag = ""
+		Me.Label313.Text = "[Address]"
+		Me.Label313.Top = 1.104167F
+		Me.Label313.Width = 0.9166667F
+		' 
+		' Label314
+		' 
+		Me.Label314.Height = 0.2083333F
+		Me.Label314.HyperLink = Nothing
+		Me.Label314.Left = 3.375F
+		Me.Label314.Name = "Label314"
+		Me.Label314.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label314.Tag = ""
+		Me.Label314.Text = "[City, State, ZipCode]"
+		Me.Label314.Top = 1.354167F
+		Me.Label314.Width = 1.500333F
+		' 
+		' Label501
+		' 
+		Me.Label501.Height = 0.2083333F
+		Me.Label501.HyperLink = Nothing
+		Me.Label501.Left = 0.375F
+		Me.Label501.Name = "Label501"
+		Me.Label501.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label501.Tag = ""
+		Me.Label501.Text = "Dear"
+		Me.Label501.Top = 1.895833F
+		Me.Label501.Width = 0.375F
+		' 
+		' txtFamilyName_Dear
+		' 
+		Me.txtFamilyName_Dear.CanGrow = False
+		Me.txtFamilyName_Dear.DataField = "FamilyName"
+		Me.txtFamilyName_Dear.Height = 0.2083333F
+		Me.txtFamilyName_Dear.Left = 0.75F
+		Me.txtFamilyName_Dear.Name = "txtFamilyName_Dear"
+		Me.txtFamilyName_Dear.Style = "color: Black; font-weight: normal; text-align: left; white-space: nowrap"
+		Me.txtFamilyName_Dear.Tag = ""
+		Me.txtFamilyName_Dear.Text = "FamilyName"
+		Me.txtFamilyName_Dear.Top = 1.895833F
+		Me.txtFamilyName_Dear.Width = 2.21875F
+		' 
+		' txtEffectiveDate
+		' 
+		Me.txtEffectiveDate.DataField = "EffectiveDate"
+		Me.txtEffectiveDate.Height = 0.2083333F
+		Me.txtEffectiveDate.Left = 4.666667F
+		Me.txtEffectiveDate.Name = "txtEffectiveDate"
+		Me.txtEffectiveDate.OutputFormat = resources.GetString("txtEffectiveDate.OutputFormat")
+		Me.txtEffectiveDate.Style = "background-color: White; color: Black; font-weight: normal; text-align: center"
+		Me.txtEffectiveDate.Tag = ""
+		Me.txtEffectiveDate.Text = "EffectiveDate"
+		Me.txtEffectiveDate.Top = 2.604167F
+		Me.txtEffectiveDate.Width = 0.7916667F
+		' 
+		' Line325
+		' 
+		Me.Line325.Height = 0.0F
+		Me.Line325.Left = 4.666667F
+		Me.Line325.LineWeight = 0F
+		Me.Line325.Name = "Line325"
+		Me.Line325.Tag = ""
+		Me.Line325.Top = 2.760417F
+		Me.Line325.Width = 0.7916665F
+		Me.Line325.X1 = 4.666667F
+		Me.Line325.X2 = 5.458333F
+		Me.Line325.Y1 = 2.760417F
+		Me.Line325.Y2 = 2.760417F
+		' 
+		' Label326
+		' 
+		Me.Label326.Height = 0.2083333F
+		Me.Label326.HyperLink = Nothing
+		Me.Label326.Left = 5.458333F
+		Me.Label326.Name = "Label326"
+		Me.Label326.Style = "color: Black; font-weight: normal; text-align: center"
+		Me.Label326.Tag = ""
+		Me.Label326.Text = "has been"
+		Me.Label326.Top = 2.604167F
+		Me.Label326.Width = 0.6458333F
+		' 
+		' Label327
+		' 
+		Me.Label327.Height = 0.2083333F
+		Me.Label327.HyperLink = Nothing
+		Me.Label327.Left = 0.375F
+		Me.Label327.Name = "Label327"
+		Me.Label327.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label327.Tag = ""
+		Me.Label327.Text = "referred to the following child care agency:"
+		Me.Label327.Top = 2.895833F
+		Me.Label327.Width = 2.870139F
+		' 
+		' Label331
+		' 
+		Me.Label331.Height = 0.2083333F
+		Me.Label331.HyperLink = Nothing
+		Me.Label331.Left = 0.375F
+		Me.Label331.Name = "Label331"
+		Me.Label331.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label331.Tag = ""
+		Me.Label331.Text = "The agency above will be handling your request and helping you with your child car" & "e needs."
+		Me.Label331.Top = 4.145833F
+		Me.Label331.Width = 5.745139F
+		' 
+		' Label332
+		' 
+		Me.Label332.Height = 0.2083333F
+		Me.Label332.HyperLink = Nothing
+		Me.Label332.Left = 0.375F
+		Me.Label332.Name = "Label332"
+		Me.Label332.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label332.Tag = ""
+		Me.Label332.Text = "You should hear from this agency within the next few days.  If you have any questi" & "ons about"
+		Me.Label332.Top = 4.395833F
+		Me.Label332.Width = 6.245139F
+		' 
+		' Label333
+		' 
+		Me.Label333.Height = 0.2083333F
+		Me.Label333.HyperLink = Nothing
+		Me.Label333.Left = 0.375F
+		Me.Label333.Name = "Label333"
+		Me.Label333.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label333.Tag = ""
+		Me.Label333.Text = "this letter, please call"
+		Me.Label333.Top = 4.645833F
+		Me.Label333.Width = 1.333333F
+		' 
+		' txtSpecialistName_Call
+		' 
+		Me.txtSpecialistName_Call.DataField = "SpecialistName"
+		Me.txtSpecialistName_Call.Height = 0.2083333F
+		Me.txtSpecialistName_Call.Left = 1.739583F
+		Me.txtSpecialistName_Call.Name = "txtSpecialistName_Call"
+		Me.txtSpecialistName_Call.Style = "background-color: White; color: Black; font-weight: normal; text-align: left; wh" & "ite-space: nowrap"
+		Me.txtSpecialistName_Call.Tag = ""
+		Me.txtSpecialistName_Call.Text = "SpecialistName"
+		Me.txtSpecialistName_Call.Top = 4.645833F
+		Me.txtSpecialistName_Call.Width = 2.09375F
+		' 
+		' Line336
+		' 
+		Me.Line336.Height = 0.0F
+		Me.Line336.Left = 1.708333F
+		Me.Line336.LineWeight = 0F
+		Me.Line336.Name = "Line336"
+		Me.Line336.Tag = ""
+		Me.Line336.Top = 4.854167F
+		Me.Line336.Width = 2.125F
+		Me.Line336.X1 = 1.708333F
+		Me.Line336.X2 = 3.833333F
+		Me.Line336.Y1 = 4.854167F
+		Me.Line336.Y2 = 4.854167F
+		' 
+		' Line338
+		' 
+		Me.Line338.Height = 0.0F
+		Me.Line338.Left = 4.03125F
+		Me.Line338.LineWeight = 0F
+		Me.Line338.Name = "Line338"
+		Me.Line338.Tag = ""
+		Me.Line338.Top = 4.854167F
+		Me.Line338.Width = 1.677083F
+		Me.Line338.X1 = 4.03125F
+		Me.Line338.X2 = 5.708333F
+		Me.Line338.Y1 = 4.854167F
+		Me.Line338.Y2 = 4.854167F
+		' 
+		' Label340
+		' 
+		Me.Label340.Height = 0.2083333F
+		Me.Label340.HyperLink = Nothing
+		Me.Label340.Left = 3.833333F
+		Me.Label340.Name = "Label340"
+		Me.Label340.Style = "color: Black; font-weight: normal; text-align: center"
+		Me.Label340.Tag = ""
+		Me.Label340.Text = "at"
+		Me.Label340.Top = 4.645833F
+		Me.Label340.Width = 0.1770833F
+		' 
+		' txtAgencyAddress
+		' 
+		Me.txtAgencyAddress.CanGrow = False
+		Me.txtAgencyAddress.DataField = "AgencyCityStateZipFormatted"
+		Me.txtAgencyAddress.Height = 0.2083333F
+		Me.txtAgencyAddress.Left = 0.0F
+		Me.txtAgencyAddress.Name = "txtAgencyAddress"
+		Me.txtAgencyAddress.Style = "background-color: White; color: Black; font-weight: normal; text-align: center"
+		Me.txtAgencyAddress.Tag = ""
+		Me.txtAgencyAddress.Text = "=([AgencyStreetAddress]) & "", "" & ([AgencyCityState]) & ""  "" & (FormatField([AgencyZipCode],""ZipCode""))"
+		Me.txtAgencyAddress.Top = 3.520833F
+		Me.txtAgencyAddress.Width = 6.916667F
+		' 
+		' txtAgencyPhoneNumber
+		' 
+		Me.txtAgencyPhoneNumber.CanGrow = False
+		Me.txtAgencyPhoneNumber.DataField = "AgencyPhone"
+		Me.txtAgencyPhoneNumber.Height = 0.2083333F
+		Me.txtAgencyPhoneNumber.Left = 0.0F
+		Me.txtAgencyPhoneNumber.Name = "txtAgencyPhoneNumber"
+		Me.txtAgencyPhoneNumber.Style = "background-color: White; color: Black; font-weight: normal; text-align: center"
+		Me.txtAgencyPhoneNumber.Tag = ""
+		Me.txtAgencyPhoneNumber.Text = "=FormatField([AgencyPhoneNumber],""PhoneNumber"")"
+		Me.txtAgencyPhoneNumber.Top = 3.770833F
+		Me.txtAgencyPhoneNumber.Width = 6.916667F
+		' 
+		' txtAgencyName
+		' 
+		Me.txtAgencyName.CanGrow = False
+		Me.txtAgencyName.DataField = "AgencyName"
+		Me.txtAgencyName.Height = 0.2083333F
+		Me.txtAgencyName.Left = 0.0F
+		Me.txtAgencyName.Name = "txtAgencyName"
+		Me.txtAgencyName.Style = "background-color: White; color: Black; font-weight: normal; text-align: center"
+		Me.txtAgencyName.Tag = ""
+		Me.txtAgencyName.Text = "AgencyName"
+		Me.txtAgencyName.Top = 3.270833F
+		Me.txtAgencyName.Width = 6.916667F
+		' 
+		' Line345
+		' 
+		Me.Line345.Height = 0.0F
+		Me.Line345.Left = 0.3854167F
+		Me.Line345.LineWeight = 2F
+		Me.Line345.Name = "Line345"
+		Me.Line345.Tag = ""
+		Me.Line345.Top = 0.2291666F
+		Me.Line345.Width = 6.208333F
+		Me.Line345.X1 = 0.3854167F
+		Me.Line345.X2 = 6.59375F
+		Me.Line345.Y1 = 0.2291666F
+		Me.Line345.Y2 = 0.2291666F
+		' 
+		' Line346
+		' 
+		Me.Line346.Height = 0.0F
+		Me.Line346.Left = 0.375F
+		Me.Line346.LineWeight = 0F
+		Me.Line346.Name = "Line346"
+		Me.Line346.Tag = ""
+		Me.Line346.Top = 0.8125F
+		Me.Line346.Width = 2.957638F
+		Me.Line346.X1 = 0.375F
+		Me.Line346.X2 = 3.332638F
+		Me.Line346.Y1 = 0.8125F
+		Me.Line346.Y2 = 0.8125F
+		' 
+		' Line347
+		' 
+		Me.Line347.Height = 0.0F
+		Me.Line347.Left = 0.375F
+		Me.Line347.LineWeight = 0F
+		Me.Line347.Name = "Line347"
+		Me.Line347.Tag = ""
+		Me.Line347.Top = 1.0625F
+		Me.Line347.Width = 2.957638F
+		Me.Line347.X1 = 0.375F
+		Me.Line347.X2 = 3.332638F
+		Me.Line347.Y1 = 1.0625F
+		Me.Line347.Y2 = 1.0625F
+		' 
+		' Line348
+		' 
+		Me.Line348.Height = 0.0F
+		Me.Line348.Left = 0.375F
+		Me.Line348.LineWeight = 0F
+		Me.Line348.Name = "Line348"
+		Me.Line348.Tag = ""
+		Me.Line348.Top = 1.3125F
+		Me.Line348.Width = 2.957638F
+		Me.Line348.X1 = 0.375F
+		Me.Line348.X2 = 3.332638F
+		Me.Line348.Y1 = 1.3125F
+		Me.Line348.Y2 = 1.3125F
+		' 
+		' Line349
+		' 
+		Me.Line349.Height = 0.0F
+		Me.Line349.Left = 0.375F
+		Me.Line349.LineWeight = 0F
+		Me.Line349.Name = "Line349"
+		Me.Line349.Tag = ""
+		Me.Line349.Top = 1.5625F
+		Me.Line349.Width = 2.957638F
+		Me.Line349.X1 = 0.375F
+		Me.Line349.X2 = 3.332638F
+		Me.Line349.Y1 = 1.5625F
+		Me.Line349.Y2 = 1.5625F
+		' 
+		' Label350
+		' 
+		Me.Label350.Height = 0.1875F
+		Me.Label350.HyperLink = Nothing
+		Me.Label350.Left = 5.71875F
+		Me.Label350.Name = "Label350"
+		Me.Label350.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label350.Tag = ""
+		Me.Label350.Text = "."
+		Me.Label350.Top = 4.6875F
+		Me.Label350.Width = 0.08333334F
+		' 
+		' Label352
+		' 
+		Me.Label352.Height = 0.1666667F
+		Me.Label352.HyperLink = Nothing
+		Me.Label352.Left = 0.75F
+		Me.Label352.Name = "Label352"
+		Me.Label352.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+		Me.Label352.Tag = ""
+		Me.Label352.Text = "[Participant's Name]"
+		Me.Label352.Top = 2.104167F
+		Me.Label352.Width = 2.218055F
+		' 
+		' Label433
+		' 
+		Me.Label433.Height = 0.2083333F
+		Me.Label433.HyperLink = Nothing
+		Me.Label433.Left = 2.96875F
+		Me.Label433.Name = "Label433"
+		Me.Label433.Style = "color: Black; font-weight: normal; text-align: left"
+		Me.Label433.Tag = ""
+		Me.Label433.Text = ","
+		Me.Label433.Top = 1.947917F
+		Me.Label433.Width = 0.08333334F
+		' 
+		' Line353
+		' 
+		Me.Line353.Height = 0.0F
+		Me.Line353.Left = 0.75F
+		Me.Line353.LineWeight = 0F
+		Me.Line353.Name = "Line353"
+		Me.Line353.Tag = ""
+		Me.Line353.Top = 2.104167F
+		Me.Line353.Width = 2.218055F
+		Me.Line353.X1 = 0.75F
+		Me.Line353.X2 = 2.968055F
+		Me.Line353.Y1 = 2.104167F
+		Me.Line353.Y2 = 2.104167F
+		' 
+		' Label354
+		' 
+		Me.Label354.Height = 0.1666667F
+		Me.Label354.HyperLink = Nothing
+		Me.Label354.Left = 4.666667F
+		Me.Label354.Name = "Label354"
+		Me.Label354.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+		Me.Label354.Tag = ""
+		Me.Label354.Text = "[Date]"
+		Me.Label354.Top = 2.760417F
+		Me.Label354.Width = 0.7916667F
+		' 
+		' Label355
+		' 
+		Me.Label355.Height = 0.1666667F
+		Me.Label355.HyperLink = Nothing
+		Me.Label355.Left = 1.739583F
+		Me.Label355.Name = "Label355"
+		Me.Label355.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; white-spac" & "e: nowrap"
+		Me.Label355.Tag = ""
+		Me.Label355.Text = "[Staff Name]"
+		Me.Label355.Top = 4.854167F
+		Me.Label355.Width = 2.09375F
+		' 
+		' Label356
+		' 
+		Me.Label356.Height = 0.1666667F
+		Me.Label356.HyperLink = Nothing
+		Me.Label356.Left = 4.03125F
+		Me.Label356.Name = "Label356"
+		Me.Label356.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+		Me.Label356.Tag = ""
+		Me.Label356.Text = "[Telephone Number]"
+		Me.Label356.Top = 4.854167F
+		Me.Label356.Width = 1.65625F
+		' 
+		' FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
+		' 
+		Me.MasterReport = False
+		ds.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportUser\Documents\CAREReport" &
+	"2000(5.18).mdb"
+		ds.SQL = "Select * from [qrptFamilyNOA_TALREVAN_ST110B]"
+		Me.DataSource = ds
+		Me.PageSettings.Margins.Bottom = 0.4F
+		Me.PageSettings.Margins.Left = 0.75F
+		Me.PageSettings.Margins.Right = 0.75F
+		Me.PageSettings.Margins.Top = 0.4F
+		Me.PageSettings.PaperHeight = 11.0F
+		Me.PageSettings.PaperWidth = 8.5F
+		Me.PrintWidth = 7.0F
+		Me.Script = resources.GetString("$this.Script")
+		Me.Sections.Add(Me.PageHeader)
+		Me.Sections.Add(Me.GroupHeader1)
+		Me.Sections.Add(Me.GroupHeader2)
+		Me.Sections.Add(Me.Detail1)
+		Me.Sections.Add(Me.GroupFooter2)
+		Me.Sections.Add(Me.GroupFooter1)
+		Me.Sections.Add(Me.PageFooter)
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-size: 10" &
+	"pt; color: Black; ddo-char-set: 204", "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+		CType(Me.Label305, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtSpecialistPhoneNumber, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtSpecialistExtension, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label256, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtNOADate_Top, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtFamilyAddress, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtFamilyCityStateZip, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtCaseName, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label299, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Text276, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label300, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label301, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label250, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtAgencyPhone, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label310, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label311, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label312, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label313, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label314, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label501, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtFamilyName_Dear, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtEffectiveDate, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label326, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label327, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label331, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label332, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label333, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtSpecialistName_Call, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label340, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtAgencyAddress, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtAgencyPhoneNumber, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtAgencyName, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label350, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label352, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label433, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label354, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label355, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label356, System.ComponentModel.ISupportInitialize).EndInit()
+	End Sub
+	Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+	Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+	Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+	Private WithEvents GroupHeader1 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label305 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents GroupHeader2 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents txtSpecialistPhoneNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtSpecialistExtension As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label256 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtNOADate_Top As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCaseName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label299 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text276 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label300 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label301 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label250 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line306 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line308 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtAgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label310 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label311 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label312 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label313 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label314 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label501 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyName_Dear As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtEffectiveDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line325 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label326 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label327 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label331 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label332 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label333 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSpecialistName_Call As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line336 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line338 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label340 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAgencyAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyPhoneNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtAgencyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line345 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line346 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line347 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line348 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line349 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label350 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label352 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label433 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line353 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label354 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label355 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label356 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents GroupFooter2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+End Class

@@ -1,0 +1,67 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FamilyNOAReport_ZALDEMEX_DefaultSpanish
+  Inherits GrapeCity.ActiveReports.SectionReport
+
+  Friend WithEvents SignImage As GrapeCity.ActiveReports.SectionReportModel.Picture
+  Friend WithEvents HearingAgencyStreetAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents txtHearingCityStateZipCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents txtAppealsContact As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents txtHearingPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox14 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox15 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox16 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox26 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents Line27 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line28 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line26 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line29 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line30 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line31 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line13 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+  Friend WithEvents Line32 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line33 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line34 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line35 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line36 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line38 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Label26 As GrapeCity.ActiveReports.SectionReportModel.Label
+  Friend WithEvents Line39 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line40 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+  Friend WithEvents Line41 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line42 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line17 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents TextBox28 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents Line43 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line44 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Label28 As GrapeCity.ActiveReports.SectionReportModel.Label
+  Friend WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+  Friend WithEvents Line12 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line19 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents TextBox30 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox29 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents Line22 As GrapeCity.ActiveReports.SectionReportModel.Line
+  Friend WithEvents TextBox31 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox32 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox33 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox34 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox35 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox36 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox37 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox38 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox39 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox40 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox41 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox42 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents CheckBox21 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+  Friend WithEvents CheckBox22 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+  Friend WithEvents TextBox43 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox44 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox18 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox45 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+  Friend WithEvents TextBox46 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class

@@ -1,0 +1,81 @@
+Imports GrapeCity.ActiveReports
+
+Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish_Approval
+
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label512 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label513 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label514 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line520 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label521 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line522 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label523 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label524 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label525 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label527 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label528 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtPTfee As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents AgencyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents CityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents AgencyPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents AgencyFeesPolicySpanish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents AppealDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCSPPdate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCAPPdate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtC3APdate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCCTRdate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtC2APdate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtOtherDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextFamilySize As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextFamilyIncome As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextFamilyFeeEffectiveDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextFirstFamilyPayment As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line561 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label564 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label565 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyID_FeeHeader As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtEffectiveDate_FeeHeader As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label230 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label243 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label254 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label339 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label341 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label345 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label347 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label352 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label356 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label358 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label360 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label362 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label364 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label438 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label439 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label440 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label441 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label443 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label444 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label227 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents NOAText As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label264 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line267 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line268 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line269 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label432 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label425 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label372 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtTrackingNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label183 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label182 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label186 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label489 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label490 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label491 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label492 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line493 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line494 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line495 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents GivenDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindowSpanish
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,81 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class FamilyNOAReport_ZENROVEX_Default_DelinquentFees
+    Inherits GrapeCity.ActiveReports.SectionReport
+    Private WithEvents txtDOB5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label635 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line636 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label638 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line639 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label641 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line642 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label644 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line645 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label647 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line648 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label650 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line651 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label653 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line654 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label658 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line657 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label659 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line660 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label662 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line663 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label665 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line666 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtChild8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label668 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line669 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents txtDOB8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label671 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label230 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label339 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label341 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label345 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label347 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label443 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label549 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label590 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label591 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label592 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label593 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label594 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label595 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtPScDay As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents DelinqFeesPolicy As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtNotice As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtUnpaidFees As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtDelinquencyPeriod As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtFamilyID_FeeHeader As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents txtEffectiveDate_FeeHeader As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label227 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents NOAText As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label264 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Line267 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line268 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Line269 As GrapeCity.ActiveReports.SectionReportModel.Line
+	Private WithEvents Label432 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label425 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label372 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents txtTrackingNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+	Private WithEvents Label183 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label182 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label186 As GrapeCity.ActiveReports.SectionReportModel.Label
+	Private WithEvents Label489 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

@@ -1,0 +1,950 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+Imports GrapeCity.ActiveReports.SectionReportModel
+
+Partial Public Class FamilyNOAReport_ZENROVEX_Default_Recertification
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart4()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FamilyNOAReport_ZENROVEX_Default_Recertification))
+        '
+        'Box298
+        '
+        Me.Box298.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box298.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box298.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box298.Height = 0.1402778!
+        Me.Box298.Left = 0.25!
+        Me.Box298.Name = "Box298"
+        Me.Box298.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Box298.Tag = ""
+        Me.Box298.Top = 2.9415!
+        Me.Box298.Width = 0.1402778!
+        '
+        'Label300
+        '
+        Me.Label300.Height = 0.21875!
+        Me.Label300.HyperLink = Nothing
+        Me.Label300.Left = 1.490116E-08!
+        Me.Label300.Name = "Label300"
+        Me.Label300.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label300.Tag = ""
+        Me.Label300.Text = "Step 2:"
+        Me.Label300.Top = 3.546!
+        Me.Label300.Width = 0.5!
+        '
+        'Label301
+        '
+        Me.Label301.Height = 0.1886663!
+        Me.Label301.HyperLink = Nothing
+        Me.Label301.Left = 0.5420001!
+        Me.Label301.Name = "Label301"
+        Me.Label301.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label301.Tag = ""
+        Me.Label301.Text = "Make a copy of this page and fax, mail or hand deliver to the agency as follows:"
+        Me.Label301.Top = 3.556!
+        Me.Label301.Width = 7.041667!
+        '
+        'Label305
+        '
+        Me.Label305.Height = 0.2083333!
+        Me.Label305.HyperLink = Nothing
+        Me.Label305.Left = 0.241!
+        Me.Label305.Name = "Label305"
+        Me.Label305.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label305.Tag = ""
+        Me.Label305.Text = "Agency Name"
+        Me.Label305.Top = 4.12875!
+        Me.Label305.Width = 2.0!
+        '
+        'Label306
+        '
+        Me.Label306.Height = 0.2083333!
+        Me.Label306.HyperLink = Nothing
+        Me.Label306.Left = 0.241!
+        Me.Label306.Name = "Label306"
+        Me.Label306.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label306.Tag = ""
+        Me.Label306.Text = "Mailing Address"
+        Me.Label306.Top = 4.482916!
+        Me.Label306.Width = 2.0!
+        '
+        'Label307
+        '
+        Me.Label307.Height = 0.2083333!
+        Me.Label307.HyperLink = Nothing
+        Me.Label307.Left = 4.438917!
+        Me.Label307.Name = "Label307"
+        Me.Label307.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label307.Tag = ""
+        Me.Label307.Text = "City/State                                                          Zip Code"
+        Me.Label307.Top = 4.461833!
+        Me.Label307.Width = 3.427083!
+        '
+        'Label308
+        '
+        Me.Label308.Height = 0.2083333!
+        Me.Label308.HyperLink = Nothing
+        Me.Label308.Left = 0.241!
+        Me.Label308.Name = "Label308"
+        Me.Label308.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label308.Tag = ""
+        Me.Label308.Text = "Agency Contact (name)"
+        Me.Label308.Top = 4.8475!
+        Me.Label308.Width = 2.0!
+        '
+        'Label309
+        '
+        Me.Label309.Height = 0.2083333!
+        Me.Label309.HyperLink = Nothing
+        Me.Label309.Left = 0.241!
+        Me.Label309.Name = "Label309"
+        Me.Label309.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.Label309.Tag = ""
+        Me.Label309.Text = "Contact Telephone #"
+        Me.Label309.Top = 5.180583!
+        Me.Label309.Width = 2.03125!
+        '
+        'Text315
+        '
+        Me.Text315.DataField = "HearingAgencyName"
+        Me.Text315.Height = 0.1666667!
+        Me.Text315.Left = 0.241!
+        Me.Text315.Name = "Text315"
+        Me.Text315.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left"
+        Me.Text315.Tag = ""
+        Me.Text315.Text = "HearingAgencyName"
+        Me.Text315.Top = 3.941!
+        Me.Text315.Width = 7.625!
+        '
+        'Text317
+        '
+        Me.Text317.DataField = "HearingAgencyStreetAddress"
+        Me.Text317.Height = 0.1666667!
+        Me.Text317.Left = 0.241!
+        Me.Text317.Name = "Text317"
+        Me.Text317.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 0"
+        Me.Text317.Tag = ""
+        Me.Text317.Text = "HearingAgencyStreetAddress"
+        Me.Text317.Top = 4.2955!
+        Me.Text317.Width = 4.083333!
+        '
+        'AppealsContactPhone
+        '
+        Me.AppealsContactPhone.DataField = "AppealsContactPhone"
+        Me.AppealsContactPhone.Height = 0.1666667!
+        Me.AppealsContactPhone.Left = 0.241!
+        Me.AppealsContactPhone.Name = "AppealsContactPhone"
+        Me.AppealsContactPhone.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; tex" &
+    "t-align: left; ddo-char-set: 1"
+        Me.AppealsContactPhone.Tag = ""
+        Me.AppealsContactPhone.Text = "=FormatField([AppealsContactPhone],""PhoneNumber"")"
+        Me.AppealsContactPhone.Top = 5.0135!
+        Me.AppealsContactPhone.Width = 1.541667!
+        '
+        'Label321
+        '
+        Me.Label321.Height = 0.2083333!
+        Me.Label321.HyperLink = Nothing
+        Me.Label321.Left = 0!
+        Me.Label321.Name = "Label321"
+        Me.Label321.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label321.Tag = ""
+        Me.Label321.Text = "Step 3:"
+        Me.Label321.Top = 5.743333!
+        Me.Label321.Width = 0.5!
+        '
+        'Label322
+        '
+        Me.Label322.Height = 0.34375!
+        Me.Label322.HyperLink = Nothing
+        Me.Label322.Left = 0.125!
+        Me.Label322.Name = "Label322"
+        Me.Label322.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label322.Tag = ""
+        Me.Label322.Text = resources.GetString("Label322.Text")
+        Me.Label322.Top = 5.764!
+        Me.Label322.Width = 7.773!
+        '
+        'Label323
+        '
+        Me.Label323.Height = 0.2083333!
+        Me.Label323.HyperLink = Nothing
+        Me.Label323.Left = 0!
+        Me.Label323.Name = "Label323"
+        Me.Label323.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label323.Tag = ""
+        Me.Label323.Text = "Step 4:"
+        Me.Label323.Top = 6.443194!
+        Me.Label323.Width = 0.5!
+        '
+        'Label324
+        '
+        Me.Label324.Height = 0.1875!
+        Me.Label324.HyperLink = Nothing
+        Me.Label324.Left = 0.5416667!
+        Me.Label324.Name = "Label324"
+        Me.Label324.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label324.Tag = ""
+        Me.Label324.Text = "Arrive at the scheduled hearing at least 10 minutes in advance. You shall have an " &
+    "opportunity to explain the reason(s) "
+        Me.Label324.Top = 6.455!
+        Me.Label324.Width = 7.416334!
+        '
+        'Label325
+        '
+        Me.Label325.Height = 0.2083333!
+        Me.Label325.HyperLink = Nothing
+        Me.Label325.Left = 0!
+        Me.Label325.Name = "Label325"
+        Me.Label325.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label325.Tag = ""
+        Me.Label325.Text = "Step 5:"
+        Me.Label325.Top = 7.245!
+        Me.Label325.Width = 0.5!
+        '
+        'Label326
+        '
+        Me.Label326.Height = 0.25!
+        Me.Label326.HyperLink = Nothing
+        Me.Label326.Left = 0.522!
+        Me.Label326.Name = "Label326"
+        Me.Label326.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label326.Tag = ""
+        Me.Label326.Text = "Within 10 calendar days after your local appeal hearing, you will be issued a loca" &
+    "l hearing decision letter. "
+        Me.Label326.Top = 7.245!
+        Me.Label326.Width = 7.416667!
+        '
+        'Label327
+        '
+        Me.Label327.Height = 0.2083333!
+        Me.Label327.HyperLink = Nothing
+        Me.Label327.Left = 0!
+        Me.Label327.Name = "Label327"
+        Me.Label327.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label327.Tag = ""
+        Me.Label327.Text = "Step 6:"
+        Me.Label327.Top = 7.61!
+        Me.Label327.Width = 0.5!
+        '
+        'Label328
+        '
+        Me.Label328.Height = 0.7186673!
+        Me.Label328.HyperLink = Nothing
+        Me.Label328.Left = 0.125!
+        Me.Label328.Name = "Label328"
+        Me.Label328.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label328.Tag = ""
+        Me.Label328.Text = resources.GetString("Label328.Text")
+        Me.Label328.Top = 7.61!
+        Me.Label328.Width = 7.828001!
+        '
+        'Text332
+        '
+        Me.Text332.DataField = "AppealsContactExtension"
+        Me.Text332.Height = 0.1666667!
+        Me.Text332.Left = 1.991!
+        Me.Text332.Name = "Text332"
+        Me.Text332.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 0"
+        Me.Text332.Tag = ""
+        Me.Text332.Text = "AppealsContactExtension"
+        Me.Text332.Top = 5.013917!
+        Me.Text332.Width = 0.8333333!
+        '
+        'Label334
+        '
+        Me.Label334.Height = 0.1666667!
+        Me.Label334.HyperLink = Nothing
+        Me.Label334.Left = 1.782667!
+        Me.Label334.Name = "Label334"
+        Me.Label334.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left"
+        Me.Label334.Tag = ""
+        Me.Label334.Text = "ex."
+        Me.Label334.Top = 5.013917!
+        Me.Label334.Width = 0.2083333!
+        '
+        'Label365
+        '
+        Me.Label365.Height = 0.1666667!
+        Me.Label365.HyperLink = Nothing
+        Me.Label365.Left = 0.1875!
+        Me.Label365.Name = "Label365"
+        Me.Label365.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left"
+        Me.Label365.Tag = ""
+        Me.Label365.Text = " Optional- Explain why you believe the action indicated on the reverse of this NOA i" &
+    "s incorrect (you may attach additional pages if necessary):"
+        Me.Label365.Top = 2.177083!
+        Me.Label365.Width = 7.5!
+        '
+        'Line310
+        '
+        Me.Line310.Height = 0.0!
+        Me.Line310.Left = 0.116!
+        Me.Line310.LineWeight = 0.0!
+        Me.Line310.Name = "Line310"
+        Me.Line310.Tag = ""
+        Me.Line310.Top = 4.107667!
+        Me.Line310.Width = 7.75!
+        Me.Line310.X1 = 0.116!
+        Me.Line310.X2 = 7.866!
+        Me.Line310.Y1 = 4.107667!
+        Me.Line310.Y2 = 4.107667!
+        '
+        'Line311
+        '
+        Me.Line311.Height = 0.0!
+        Me.Line311.Left = 0.116!
+        Me.Line311.LineWeight = 0.0!
+        Me.Line311.Name = "Line311"
+        Me.Line311.Tag = ""
+        Me.Line311.Top = 4.826417!
+        Me.Line311.Width = 7.75!
+        Me.Line311.X1 = 0.116!
+        Me.Line311.X2 = 7.866!
+        Me.Line311.Y1 = 4.826417!
+        Me.Line311.Y2 = 4.826417!
+        '
+        'Line312
+        '
+        Me.Line312.Height = 0.0!
+        Me.Line312.Left = 0.116!
+        Me.Line312.LineWeight = 0.0!
+        Me.Line312.Name = "Line312"
+        Me.Line312.Tag = ""
+        Me.Line312.Top = 5.180583!
+        Me.Line312.Width = 7.75!
+        Me.Line312.X1 = 0.116!
+        Me.Line312.X2 = 7.866!
+        Me.Line312.Y1 = 5.180583!
+        Me.Line312.Y2 = 5.180583!
+        '
+        'Label383
+        '
+        Me.Label383.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label383.Height = 0.3!
+        Me.Label383.HyperLink = Nothing
+        Me.Label383.Left = 0.167!
+        Me.Label383.Name = "Label383"
+        Me.Label383.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label383.Tag = ""
+        Me.Label383.Text = "  "
+        Me.Label383.Top = 1.583!
+        Me.Label383.Width = 5.979167!
+        '
+        'Label384
+        '
+        Me.Label384.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label384.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label384.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label384.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label384.Height = 0.3!
+        Me.Label384.HyperLink = Nothing
+        Me.Label384.Left = 0.167!
+        Me.Label384.Name = "Label384"
+        Me.Label384.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label384.Tag = ""
+        Me.Label384.Text = "  "
+        Me.Label384.Top = 1.885!
+        Me.Label384.Width = 3.104167!
+        '
+        'Label385
+        '
+        Me.Label385.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label385.Height = 0.3!
+        Me.Label385.HyperLink = Nothing
+        Me.Label385.Left = 3.271!
+        Me.Label385.Name = "Label385"
+        Me.Label385.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label385.Tag = ""
+        Me.Label385.Text = "  "
+        Me.Label385.Top = 1.883!
+        Me.Label385.Width = 2.875!
+        '
+        'Label386
+        '
+        Me.Label386.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label386.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label386.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label386.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label386.Height = 0.3!
+        Me.Label386.HyperLink = Nothing
+        Me.Label386.Left = 6.146!
+        Me.Label386.Name = "Label386"
+        Me.Label386.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label386.Tag = ""
+        Me.Label386.Text = "  "
+        Me.Label386.Top = 1.885!
+        Me.Label386.Width = 1.854167!
+        '
+        'Label387
+        '
+        Me.Label387.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label387.Height = 0.3!
+        Me.Label387.HyperLink = Nothing
+        Me.Label387.Left = 6.146!
+        Me.Label387.Name = "Label387"
+        Me.Label387.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label387.Tag = ""
+        Me.Label387.Text = "  "
+        Me.Label387.Top = 1.583!
+        Me.Label387.Width = 1.854167!
+        '
+        'Label388
+        '
+        Me.Label388.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label388.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label388.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label388.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label388.Height = 0.7250003!
+        Me.Label388.HyperLink = Nothing
+        Me.Label388.Left = 0.167!
+        Me.Label388.Name = "Label388"
+        Me.Label388.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label388.Tag = ""
+        Me.Label388.Text = "  "
+        Me.Label388.Top = 2.185!
+        Me.Label388.Width = 7.833333!
+        '
+        'Label390
+        '
+        Me.Label390.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label390.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label390.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label390.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label390.Height = 0.3!
+        Me.Label390.HyperLink = Nothing
+        Me.Label390.Left = 3.9375!
+        Me.Label390.Name = "Label390"
+        Me.Label390.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label390.Tag = ""
+        Me.Label390.Text = "  "
+        Me.Label390.Top = 2.91025!
+        Me.Label390.Width = 4.0625!
+        '
+        'txtAgencyContact
+        '
+        Me.txtAgencyContact.DataField = "AppealsContact"
+        Me.txtAgencyContact.Height = 0.15!
+        Me.txtAgencyContact.Left = 0.241!
+        Me.txtAgencyContact.Name = "txtAgencyContact"
+        Me.txtAgencyContact.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; tex" &
+    "t-align: left; ddo-char-set: 0"
+        Me.txtAgencyContact.Tag = ""
+        Me.txtAgencyContact.Text = "AppealsContact"
+        Me.txtAgencyContact.Top = 4.6635!
+        Me.txtAgencyContact.Width = 4.083333!
+        '
+        'Label454
+        '
+        Me.Label454.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label454.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label454.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label454.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label454.Height = 0.3!
+        Me.Label454.HyperLink = Nothing
+        Me.Label454.Left = 3.9375!
+        Me.Label454.Name = "Label454"
+        Me.Label454.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label454.Tag = ""
+        Me.Label454.Text = "  "
+        Me.Label454.Top = 3.212333!
+        Me.Label454.Width = 4.0625!
+        '
+        'Label455
+        '
+        Me.Label455.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label455.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label455.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label455.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label455.Height = 0.3!
+        Me.Label455.HyperLink = Nothing
+        Me.Label455.Left = 0.1666667!
+        Me.Label455.Name = "Label455"
+        Me.Label455.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label455.Tag = ""
+        Me.Label455.Text = "  "
+        Me.Label455.Top = 3.212333!
+        Me.Label455.Width = 3.770139!
+        '
+        'Label456
+        '
+        Me.Label456.Height = 0.1875!
+        Me.Label456.HyperLink = Nothing
+        Me.Label456.Left = 0.25!
+        Me.Label456.Name = "Label456"
+        Me.Label456.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-se" &
+    "t: 0"
+        Me.Label456.Tag = ""
+        Me.Label456.Text = "Name of authorized representative:"
+        Me.Label456.Top = 3.223!
+        Me.Label456.Width = 3.5625!
+        '
+        'Label457
+        '
+        Me.Label457.Height = 0.1875!
+        Me.Label457.HyperLink = Nothing
+        Me.Label457.Left = 4.0!
+        Me.Label457.Name = "Label457"
+        Me.Label457.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left"
+        Me.Label457.Tag = ""
+        Me.Label457.Text = "Parent Signature                                                         Date"
+        Me.Label457.Top = 3.22275!
+        Me.Label457.Width = 3.5625!
+        '
+        'Label458
+        '
+        Me.Label458.Height = 0.25!
+        Me.Label458.HyperLink = Nothing
+        Me.Label458.Left = 4.208333!
+        Me.Label458.Name = "Label458"
+        Me.Label458.Style = "color: Black; font-size: 8.25pt; font-weight: normal; text-align: left; ddo-char-se" &
+    "t: 0"
+        Me.Label458.Tag = ""
+        Me.Label458.Text = "Check box if you need an interpreter at the hearing. Language needed:"
+        Me.Label458.Top = 2.962583!
+        Me.Label458.Width = 3.708333!
+        '
+        'Box459
+        '
+        Me.Box459.BackColor = System.Drawing.Color.White
+        Me.Box459.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box459.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box459.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box459.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box459.Height = 0.1402778!
+        Me.Box459.Left = 4.0!
+        Me.Box459.Name = "Box459"
+        Me.Box459.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Box459.Tag = ""
+        Me.Box459.Top = 2.962333!
+        Me.Box459.Width = 0.1402778!
+        '
+        'Label460
+        '
+        Me.Label460.Height = 0.375!
+        Me.Label460.HyperLink = Nothing
+        Me.Label460.Left = 0.1249998!
+        Me.Label460.Name = "Label460"
+        Me.Label460.Style = "color: Black; font-style: italic; font-weight: bold; text-align: left; text-decora" &
+    "tion: underline"
+        Me.Label460.Tag = ""
+        Me.Label460.Text = "notification of the date, time and location of your appeal hearing within 10 calend" &
+    "ar days of submitting your request, please contact the local agency listed above " &
+    "immediately."
+        Me.Label460.Top = 6.068!
+        Me.Label460.Width = 7.791667!
+        '
+        'Line462
+        '
+        Me.Line462.Height = 0.0!
+        Me.Line462.Left = 0.116!
+        Me.Line462.LineWeight = 0.0!
+        Me.Line462.Name = "Line462"
+        Me.Line462.Tag = ""
+        Me.Line462.Top = 4.461833!
+        Me.Line462.Width = 7.75!
+        Me.Line462.X1 = 0.116!
+        Me.Line462.X2 = 7.866!
+        Me.Line462.Y1 = 4.461833!
+        Me.Line462.Y2 = 4.461833!
+        '
+        'Label463
+        '
+        Me.Label463.Height = 0.1875!
+        Me.Label463.HyperLink = Nothing
+        Me.Label463.Left = 0.1576667!
+        Me.Label463.Name = "Label463"
+        Me.Label463.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label463.Tag = ""
+        Me.Label463.Text = "If you prefer, you may provide the appeal information to the agency in a separate " &
+    "document or by telephone. You may also "
+        Me.Label463.Top = 5.368083!
+        Me.Label463.Width = 8.0315!
+        '
+        'Label464
+        '
+        Me.Label464.Height = 0.1875!
+        Me.Label464.HyperLink = Nothing
+        Me.Label464.Left = 0.1576667!
+        Me.Label464.Name = "Label464"
+        Me.Label464.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label464.Tag = ""
+        Me.Label464.Text = "request that your hearing be recorded."
+        Me.Label464.Top = 5.555583!
+        Me.Label464.Width = 2.427333!
+        '
+        'Label465
+        '
+        Me.Label465.Height = 0.1875!
+        Me.Label465.HyperLink = Nothing
+        Me.Label465.Left = 2.573!
+        Me.Label465.Name = "Label465"
+        Me.Label465.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label465.Tag = ""
+        Me.Label465.Text = "** "
+        Me.Label465.Top = 5.5345!
+        Me.Label465.Width = 0.1666667!
+        '
+        'Label466
+        '
+        Me.Label466.Height = 0.1875!
+        Me.Label466.HyperLink = Nothing
+        Me.Label466.Left = 2.698!
+        Me.Label466.Name = "Label466"
+        Me.Label466.Style = "color: Black; font-weight: bold; text-align: left; text-decoration: underline"
+        Me.Label466.Tag = ""
+        Me.Label466.Text = "Please keep a copy of both sides of this form for your records."
+        Me.Label466.Top = 5.555333!
+        Me.Label466.Width = 4.250333!
+        '
+        'Label467
+        '
+        Me.Label467.Height = 0.1875!
+        Me.Label467.HyperLink = Nothing
+        Me.Label467.Left = 6.822!
+        Me.Label467.Name = "Label467"
+        Me.Label467.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label467.Tag = ""
+        Me.Label467.Text = "** "
+        Me.Label467.Top = 5.5345!
+        Me.Label467.Width = 0.1666667!
+        '
+        'Label468
+        '
+        Me.Label468.Height = 0.1875!
+        Me.Label468.HyperLink = Nothing
+        Me.Label468.Left = 6.052001!
+        Me.Label468.Name = "Label468"
+        Me.Label468.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label468.Tag = ""
+        Me.Label468.Text = "** "
+        Me.Label468.Top = 5.920001!
+        Me.Label468.Width = 0.1666667!
+        '
+        'Label469
+        '
+        Me.Label469.Height = 0.1875!
+        Me.Label469.HyperLink = Nothing
+        Me.Label469.Left = 6.254!
+        Me.Label469.Name = "Label469"
+        Me.Label469.Style = "color: Black; font-style: italic; font-weight: bold; text-align: left; text-decora" &
+    "tion: underline"
+        Me.Label469.Tag = ""
+        Me.Label469.Text = "If you do not get written"
+        Me.Label469.Top = 5.920001!
+        Me.Label469.Width = 1.708333!
+        '
+        'Label470
+        '
+        Me.Label470.Height = 0.1875!
+        Me.Label470.HyperLink = Nothing
+        Me.Label470.Left = 3.967!
+        Me.Label470.Name = "Label470"
+        Me.Label470.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label470.Tag = ""
+        Me.Label470.Text = "** "
+        Me.Label470.Top = 6.214!
+        Me.Label470.Width = 0.1666667!
+        '
+        'Label471
+        '
+        Me.Label471.Height = 0.375!
+        Me.Label471.HyperLink = Nothing
+        Me.Label471.Left = 0.125!
+        Me.Label471.Name = "Label471"
+        Me.Label471.Style = "color: Black; font-weight: bold; text-align: left; text-decoration: underline"
+        Me.Label471.Tag = ""
+        Me.Label471.Text = "the scheduled hearing, you will be deemed to have abandoned your appeal, the inten" &
+    "ded action on the NOA will no longer be suspended and the action will become effe" &
+    "ctive."
+        Me.Label471.Top = 6.818194!
+        Me.Label471.Width = 7.791667!
+        '
+        'Label472
+        '
+        Me.Label472.Height = 0.1979167!
+        Me.Label472.HyperLink = Nothing
+        Me.Label472.Left = 2.462!
+        Me.Label472.Name = "Label472"
+        Me.Label472.Style = "color: Black; font-weight: bold; text-align: left; text-decoration: underline"
+        Me.Label472.Tag = ""
+        Me.Label472.Text = "If neither you nor your authorized representative appear at the time and location o" &
+    "f "
+        Me.Label472.Top = 6.622362!
+        Me.Label472.Width = 5.499001!
+        '
+        'Label473
+        '
+        Me.Label473.Height = 0.1875!
+        Me.Label473.HyperLink = Nothing
+        Me.Label473.Left = 2.334!
+        Me.Label473.Name = "Label473"
+        Me.Label473.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label473.Tag = ""
+        Me.Label473.Text = "** "
+        Me.Label473.Top = 6.642362!
+        Me.Label473.Width = 0.1666667!
+        '
+        'Label474
+        '
+        Me.Label474.Height = 0.1875!
+        Me.Label474.HyperLink = Nothing
+        Me.Label474.Left = 0.125!
+        Me.Label474.Name = "Label474"
+        Me.Label474.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.Label474.Tag = ""
+        Me.Label474.Text = "you believe the NOA was incorrect."
+        Me.Label474.Top = 6.630694!
+        Me.Label474.Width = 2.229!
+        '
+        'Label475
+        '
+        Me.Label475.Height = 0.1875!
+        Me.Label475.HyperLink = Nothing
+        Me.Label475.Left = 3.989583!
+        Me.Label475.Name = "Label475"
+        Me.Label475.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label475.Tag = ""
+        Me.Label475.Text = "** "
+        Me.Label475.Top = 6.974444!
+        Me.Label475.Width = 0.1666667!
+        '
+        'Label476
+        '
+        Me.Label476.Height = 0.1875!
+        Me.Label476.HyperLink = Nothing
+        Me.Label476.Left = 0.1249995!
+        Me.Label476.Name = "Label476"
+        Me.Label476.Style = "color: Black; font-style: italic; font-weight: bold; text-align: left; text-decora" &
+    "tion: underline"
+        Me.Label476.Tag = ""
+        Me.Label476.Text = "not receive the decision letter, please contact the local agency listed above imme" &
+    "diately."
+        Me.Label476.Top = 7.423!
+        Me.Label476.Width = 6.166!
+        '
+        'Label477
+        '
+        Me.Label477.Height = 0.1875!
+        Me.Label477.HyperLink = Nothing
+        Me.Label477.Left = 7.266!
+        Me.Label477.Name = "Label477"
+        Me.Label477.Style = "color: Black; font-style: italic; font-weight: bold; text-align: left; text-decora" &
+    "tion: underline"
+        Me.Label477.Tag = ""
+        Me.Label477.Text = "If you do"
+        Me.Label477.Top = 7.245!
+        Me.Label477.Width = 0.6666667!
+        '
+        'Label478
+        '
+        Me.Label478.Height = 0.1875!
+        Me.Label478.HyperLink = Nothing
+        Me.Label478.Left = 7.078001!
+        Me.Label478.Name = "Label478"
+        Me.Label478.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label478.Tag = ""
+        Me.Label478.Text = "** "
+        Me.Label478.Top = 7.245!
+        Me.Label478.Width = 0.1666667!
+        '
+        'Label480
+        '
+        Me.Label480.Height = 0.4169998!
+        Me.Label480.HyperLink = Nothing
+        Me.Label480.Left = 0.125!
+        Me.Label480.Name = "Label480"
+        Me.Label480.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label480.Tag = ""
+        Me.Label480.Text = "                          The MELRATIA must receive the request within 14 calendar days from the date on the written decision letter. Mail or fax your appeal to:                            "
+        Me.Label480.Top = 8.080667!
+        Me.Label480.Width = 7.783333!
+        '
+        'Label530
+        '
+        Me.Label530.Height = 0.1760004!
+        Me.Label530.HyperLink = Nothing
+        Me.Label530.Left = 0.167!
+        Me.Label530.Name = "Label530"
+        Me.Label530.Style = "color: Black; font-size: 8.25pt; font-style: normal; font-weight: bold; text-align" &
+    ": center; ddo-char-set: 0"
+        Me.Label530.Tag = ""
+        Me.Label530.Text = "FOR AGENCY USE ONLY"
+        Me.Label530.Top = 3.765!
+        Me.Label530.Width = 7.75!
+        '
+        'Label531
+        '
+        Me.Label531.Height = 0.135083!
+        Me.Label531.HyperLink = Nothing
+        Me.Label531.Left = 4.428!
+        Me.Label531.Name = "Label531"
+        Me.Label531.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label531.Tag = ""
+        Me.Label531.Text = "Contact E-mail"
+        Me.Label531.Top = 4.8475!
+        Me.Label531.Width = 2.03125!
+        '
+        'Label532
+        '
+        Me.Label532.Height = 0.15625!
+        Me.Label532.HyperLink = Nothing
+        Me.Label532.Left = 4.438917!
+        Me.Label532.Name = "Label532"
+        Me.Label532.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left; ddo-char-set:" &
+    " 0"
+        Me.Label532.Tag = ""
+        Me.Label532.Text = "Fax"
+        Me.Label532.Top = 5.180583!
+        Me.Label532.Width = 0.4270833!
+        '
+        'Label540
+        '
+        Me.Label540.Height = 0.1875!
+        Me.Label540.HyperLink = Nothing
+        Me.Label540.Left = 5.993001!
+        Me.Label540.Name = "Label540"
+        Me.Label540.Style = "color: Black; font-weight: bold; text-align: left"
+        Me.Label540.Tag = ""
+        Me.Label540.Text = "** "
+        Me.Label540.Top = 7.423!
+        Me.Label540.Width = 0.1666667!
+        '
+        'Text560
+        '
+        Me.Text560.DataField = "HearingAgencyCityState"
+        Me.Text560.Height = 0.1666667!
+        Me.Text560.Left = 4.439!
+        Me.Text560.Name = "Text560"
+        Me.Text560.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 0"
+        Me.Text560.Tag = ""
+        Me.Text560.Text = "HearingAgencyCityState"
+        Me.Text560.Top = 4.2625!
+        Me.Text560.Width = 1.916667!
+        '
+        'HearingAgencyZip
+        '
+        Me.HearingAgencyZip.DataField = "HearingAgencyZip"
+        Me.HearingAgencyZip.Height = 0.1666667!
+        Me.HearingAgencyZip.Left = 6.470002!
+        Me.HearingAgencyZip.Name = "HearingAgencyZip"
+        Me.HearingAgencyZip.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-se" &
+    "t: 0"
+        Me.HearingAgencyZip.Tag = ""
+        Me.HearingAgencyZip.Text = "=FormatField([HearingAgencyZip],""ZipCode"")"
+        Me.HearingAgencyZip.Top = 4.2625!
+        Me.HearingAgencyZip.Width = 1.395833!
+        '
+        'AppealsFax
+        '
+        Me.AppealsFax.DataField = "AppealsFax"
+        Me.AppealsFax.Height = 0.1666667!
+        Me.AppealsFax.Left = 4.438917!
+        Me.AppealsFax.Name = "AppealsFax"
+        Me.AppealsFax.Style = "color: Black; font-size: 10pt; font-weight: normal; text-align: left; ddo-char-set" &
+    ": 0"
+        Me.AppealsFax.Tag = ""
+        Me.AppealsFax.Text = "AppealsFax"
+        Me.AppealsFax.Top = 5.0035!
+        Me.AppealsFax.Width = 1.0!
+        '
+        'AppealsEmail
+        '
+        Me.AppealsEmail.DataField = "AppealsEmail"
+        Me.AppealsEmail.Height = 0.15!
+        Me.AppealsEmail.Left = 4.441!
+        Me.AppealsEmail.Name = "AppealsEmail"
+        Me.AppealsEmail.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 0"
+        Me.AppealsEmail.Tag = ""
+        Me.AppealsEmail.Text = "AppealsEmail"
+        Me.AppealsEmail.Top = 4.658501!
+        Me.AppealsEmail.Width = 3.458333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1666667!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 6.626!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label6.Tag = ""
+        Me.Label6.Text = "Family ID:"
+        Me.Label6.Top = 9.674668!
+        Me.Label6.Width = 0.59375!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "FamilyID"
+        Me.TextBox1.Height = 0.1666667!
+        Me.TextBox1.Left = 7.230165!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox1.Tag = ""
+        Me.TextBox1.Text = "FamilyID"
+        Me.TextBox1.Top = 9.675085!
+        Me.TextBox1.Width = 0.7083333!
+        '
+        'GroupFooter5
+        '
+        Me.GroupFooter5.Height = 0.0!
+        Me.GroupFooter5.Name = "GroupFooter5"
+        '
+        'GroupHeader6
+        '
+        Me.GroupHeader6.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label533, Me.Label534, Me.Label536, Me.Label537, Me.Label538, Me.Text542, Me.Label561, Me.Label562, Me.NOADate})
+        Me.GroupHeader6.Height = 1.739583!
+        Me.GroupHeader6.Name = "GroupHeader6"
+        '
+        'Label533
+        '
+        Me.Label533.Height = 0.2604167!
+        Me.Label533.HyperLink = Nothing
+        Me.Label533.Left = 0!
+        Me.Label533.Name = "Label533"
+        Me.Label533.Style = "color: Black; font-size: 14pt; font-weight: bold; text-align: center; text-decorati" &
+    "on: underline"
+        Me.Label533.Tag = ""
+        Me.Label533.Text = "NOTICE OF ACTION- RECERTIFICATION"
+        Me.Label533.Top = 0.01!
+        Me.Label533.Width = 8.0!
+
+    End Sub
+End Class

@@ -1,0 +1,132 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class FamilyNOAReport_ZENROVEX_DradaBex_Secondary
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(FamilyNOAReport_ZENROVEX_DradaBex_Secondary))
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.Box254 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Line18 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Box42 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Label183 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        CType(Me.Label183, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Height = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail1
+        '
+        Me.Detail1.BackColor = System.Drawing.Color.White
+        Me.Detail1.CanGrow = False
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Box254, Me.Line18, Me.Box42, Me.Label183})
+        Me.Detail1.Height = 0.3333333!
+        Me.Detail1.KeepTogether = True
+        Me.Detail1.Name = "Detail1"
+        '
+        'Box254
+        '
+        Me.Box254.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box254.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box254.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box254.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box254.Height = 0.3333333!
+        Me.Box254.Left = 0.0!
+        Me.Box254.Name = "Box254"
+        Me.Box254.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(10.0!, Single), Nothing, Nothing, Nothing, Nothing)
+        Me.Box254.Tag = ""
+        Me.Box254.Top = 0.0!
+        Me.Box254.Width = 7.916667!
+        '
+        'Line18
+        '
+        Me.Line18.Height = 0.3333333!
+        Me.Line18.Left = 1.375!
+        Me.Line18.LineWeight = 0.0!
+        Me.Line18.Name = "Line18"
+        Me.Line18.Tag = ""
+        Me.Line18.Top = 0.0!
+        Me.Line18.Width = 0.0!
+        Me.Line18.X1 = 1.375!
+        Me.Line18.X2 = 1.375!
+        Me.Line18.Y1 = 0.0!
+        Me.Line18.Y2 = 0.3333333!
+        '
+        'Box42
+        '
+        Me.Box42.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box42.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box42.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box42.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Box42.Height = 0.3333333!
+        Me.Box42.Left = 0.0!
+        Me.Box42.Name = "Box42"
+        Me.Box42.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(10.0!, Single), Nothing, Nothing, Nothing, Nothing)
+        Me.Box42.Tag = ""
+        Me.Box42.Top = 0.0!
+        Me.Box42.Width = 1.375!
+        '
+        'Label183
+        '
+        Me.Label183.Height = 0.1666667!
+        Me.Label183.HyperLink = Nothing
+        Me.Label183.Left = 0.04166669!
+        Me.Label183.Name = "Label183"
+        Me.Label183.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: bold; te" &
+    "xt-align: left"
+        Me.Label183.Tag = ""
+        Me.Label183.Text = "Need:"
+        Me.Label183.Top = 0.08333334!
+        Me.Label183.Width = 0.8333333!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.BackColor = System.Drawing.Color.White
+        Me.PageFooter.Height = 0.0!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        '
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\JSmith\Documents\CARERepor" &
+    "t2000(5.18).mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptFamilyNOA_MIRATIX_NeedSecondary]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 8.0!
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.PageFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-" &
+            "size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.Label183, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+    Friend WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Box254 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Box42 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Friend WithEvents Label183 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

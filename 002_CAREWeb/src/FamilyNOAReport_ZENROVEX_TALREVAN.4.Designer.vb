@@ -1,0 +1,14 @@
+Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents GroupFooter4 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents GroupHeader5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter5 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents GroupHeader6 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter6 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents GroupHeader7 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter7 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents GroupHeader8 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter8 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents GroupHeader9 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+End Class

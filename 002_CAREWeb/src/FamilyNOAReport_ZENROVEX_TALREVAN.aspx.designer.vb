@@ -1,0 +1,16 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+End Class

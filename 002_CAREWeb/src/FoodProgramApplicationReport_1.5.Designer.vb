@@ -1,0 +1,72 @@
+Partial Public Class FoodProgramApplicationReport_1
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents txtDetailTypeFooter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    Friend WithEvents txtFamilyID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    Friend WithEvents txtChildID As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents FamilyIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents FamilyIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents DetailTypeHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents DetailTypeFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents PrimaryLastNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents PrimaryLastNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents gfPageFourHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents gfPageFour As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents MessageHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents MessageFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label1English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label46English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label466English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text384English As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCenterAddressEnglish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCenterPhoneEnglish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCenterNameEnglish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilyIDHeader_E As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label380English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label381English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label382English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label383English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label385English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label387English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label388English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line389English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line390English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label402English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line403English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label13English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label464English As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line9English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line10English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line11English As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Box463English As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label1Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Text384Spanish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label465Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label464Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box463Spanish As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label466Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtAddressSpanish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label385Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line386Spanish As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label387Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label388Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label402Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line403Spanish As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label13Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line9Spanish As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtCenterNameSpanish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPhoneNumberSpanish As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line389Spanish As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line390Spanish As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtFamilyIDHeader_S As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label9Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10Spanish As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportHeader1 As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter1 As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents chkSpanish_S As GrapeCity.ActiveReports.SectionReportModel.CheckBox
+    Private WithEvents TextBox6English As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label27English As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

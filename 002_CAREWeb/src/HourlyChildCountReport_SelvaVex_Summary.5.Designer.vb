@@ -1,0 +1,52 @@
+Partial Public Class HourlyChildCountReport_SelvaVex_Summary
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ProviderIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ProviderIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents TypeIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents TypeIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Box1033 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1034 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1035 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1036 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1037 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1038 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1039 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1040 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1041 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1042 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1043 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1044 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1045 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1046 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1047 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1048 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1049 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1050 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1051 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1052 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1053 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1054 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1096 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1097 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1098 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1099 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1100 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1101 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1102 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1103 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1104 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1105 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1106 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1107 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1108 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1109 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1110 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1111 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1112 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box1113 As GrapeCity.ActiveReports.SectionReportModel.Shape
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ImmunizationRecordReport_Copy
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

@@ -1,0 +1,82 @@
+Option Strict On
+Option Explicit On
+
+Partial Public Class MELRATIA9600ReportSpanish
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label199 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtCashAidTermDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label200 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtStage1Date As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtStage3Date As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtStage2Date As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line21 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line22 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line23 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line24 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents txtActivity As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtDiversion As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents subEmploymentSchool1 As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents Label0 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label168 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents subEmploymentSchool2 As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents Label167 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label39 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label42 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label255 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label172 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label104 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label105 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label106 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtFamilyIncome As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtFamilySize As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label112 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents subIncomeSource As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents Line169 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Line170 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label173 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label174 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label175 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label267 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label31 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblPage As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents subChild As GrapeCity.ActiveReports.SectionReportModel.SubReport
+    Private WithEvents Label127 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblSigClauseSpanish2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label123 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label126 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line238 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label244 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label245 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label246 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label247 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label248 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Box268 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Box271 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label254 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label141 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label142 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label145 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label147 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label148 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label150 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label152 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

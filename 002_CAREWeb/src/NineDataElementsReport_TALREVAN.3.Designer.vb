@@ -1,0 +1,4 @@
+Partial Public Class NineDataElementsReport_TALREVAN
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

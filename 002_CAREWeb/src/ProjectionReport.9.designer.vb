@@ -1,0 +1,4 @@
+Partial Class ProjectionReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

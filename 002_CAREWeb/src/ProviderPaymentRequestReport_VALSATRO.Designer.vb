@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ProviderPaymentRequestReport_VALSATRO
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+End Class

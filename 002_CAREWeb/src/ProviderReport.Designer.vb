@@ -1,0 +1,62 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class ProviderReport
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Friend WithEvents txtProviderStatus As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label174 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label52 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line79 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Line80 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents txtReportTotal As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line159 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Line160 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label53 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label54 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label55 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label56 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProviderIDFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtProviderNameFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtProviderTypeFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtZipCodeFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Line81 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label139 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtContractDateFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label141 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label142 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label143 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label144 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtOnHoldFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSpanishSpeakingFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtAgencyOwnedCenterFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtPrintAddressFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtSortOrderFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label151 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label167 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtPurgeFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label171 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProviderStatusFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label175 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtSpecialistFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtDeniedFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label178 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label179 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtDivisionIDFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label181 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProgramFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtEffectiveDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label184 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label188 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProviderLanguageFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label192 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtServiceDateFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label200 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtStatusDateFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label202 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProSpecialistFilter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label204 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtProgramGroup As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label27 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents TextBox30 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class

@@ -1,0 +1,783 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class RosterReport_ChildListing
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    <Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RosterReport_ChildListing))
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtChildName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtBirthDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFamilyName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line295 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.txtStopDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtStartDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPhoneNumber = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtAddress = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtCounter = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.Line32 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        Me.WeekStartHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.txtProvider = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label231 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtSemester = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtSemesterYear = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtDateRange = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtWeekStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label300 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.WeekStartFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.ClassroomIDHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ClassroomIDFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Shape2 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Shape1 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Shape3 = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ProviderNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ProviderNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.ClassNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ClassNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label119 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        CType(Me.txtChildName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtBirthDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFamilyName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStopDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtStartDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPhoneNumber, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCounter, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProvider, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label231, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSemester, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSemesterYear, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtDateRange, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtWeekStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label300, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label119, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Height = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.Detail.BackColor = System.Drawing.Color.White
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtChildName, Me.txtBirthDate, Me.txtFamilyName, Me.Line295, Me.txtStopDate, Me.txtStartDate, Me.txtPhoneNumber, Me.txtAddress, Me.txtCounter})
+        Me.Detail.Height = 0.1979166!
+        Me.Detail.KeepTogether = True
+        Me.Detail.Name = "Detail"
+        '
+        'txtChildName
+        '
+        Me.txtChildName.CanGrow = False
+        Me.txtChildName.DataField = "ChildName"
+        Me.txtChildName.Height = 0.1666667!
+        Me.txtChildName.Left = 0.4166667!
+        Me.txtChildName.Name = "txtChildName"
+        Me.txtChildName.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap"
+        Me.txtChildName.Tag = ""
+        Me.txtChildName.Text = "ChildName"
+        Me.txtChildName.Top = 0.02083333!
+        Me.txtChildName.Width = 1.58!
+        '
+        'txtBirthDate
+        '
+        Me.txtBirthDate.DataField = "BirthDate"
+        Me.txtBirthDate.Height = 0.1666667!
+        Me.txtBirthDate.Left = 2.083333!
+        Me.txtBirthDate.Name = "txtBirthDate"
+        Me.txtBirthDate.OutputFormat = resources.GetString("txtBirthDate.OutputFormat")
+        Me.txtBirthDate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left"
+        Me.txtBirthDate.Tag = ""
+        Me.txtBirthDate.Text = "BirthDate"
+        Me.txtBirthDate.Top = 0.02083333!
+        Me.txtBirthDate.Width = 0.7076389!
+        '
+        'txtFamilyName
+        '
+        Me.txtFamilyName.CanGrow = False
+        Me.txtFamilyName.DataField = "ParentName"
+        Me.txtFamilyName.Height = 0.1666667!
+        Me.txtFamilyName.Left = 2.791667!
+        Me.txtFamilyName.Name = "txtFamilyName"
+        Me.txtFamilyName.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap"
+        Me.txtFamilyName.Tag = ""
+        Me.txtFamilyName.Text = "ParentName"
+        Me.txtFamilyName.Top = 0.02083333!
+        Me.txtFamilyName.Width = 1.68!
+        '
+        'Line295
+        '
+        Me.Line295.Height = 0.0!
+        Me.Line295.Left = 0.04166667!
+        Me.Line295.LineWeight = 0.0!
+        Me.Line295.Name = "Line295"
+        Me.Line295.Tag = ""
+        Me.Line295.Top = 0.0!
+        Me.Line295.Width = 9.916666!
+        Me.Line295.X1 = 0.04166667!
+        Me.Line295.X2 = 9.958333!
+        Me.Line295.Y1 = 0.0!
+        Me.Line295.Y2 = 0.0!
+        '
+        'txtStopDate
+        '
+        Me.txtStopDate.DataField = "StopDate"
+        Me.txtStopDate.Height = 0.1666667!
+        Me.txtStopDate.Left = 9.270833!
+        Me.txtStopDate.Name = "txtStopDate"
+        Me.txtStopDate.OutputFormat = resources.GetString("txtStopDate.OutputFormat")
+        Me.txtStopDate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left"
+        Me.txtStopDate.Tag = ""
+        Me.txtStopDate.Text = "StopDate"
+        Me.txtStopDate.Top = 0.02083333!
+        Me.txtStopDate.Width = 0.7076389!
+        '
+        'txtStartDate
+        '
+        Me.txtStartDate.DataField = "StartDate"
+        Me.txtStartDate.Height = 0.1666667!
+        Me.txtStartDate.Left = 8.5625!
+        Me.txtStartDate.Name = "txtStartDate"
+        Me.txtStartDate.OutputFormat = resources.GetString("txtStartDate.OutputFormat")
+        Me.txtStartDate.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left"
+        Me.txtStartDate.Tag = ""
+        Me.txtStartDate.Text = "StartDate"
+        Me.txtStartDate.Top = 0.02083333!
+        Me.txtStartDate.Width = 0.7076389!
+        '
+        'txtPhoneNumber
+        '
+        Me.txtPhoneNumber.DataField = "PrimaryHomePhone"
+        Me.txtPhoneNumber.Height = 0.1666667!
+        Me.txtPhoneNumber.Left = 7.708333!
+        Me.txtPhoneNumber.Name = "txtPhoneNumber"
+        Me.txtPhoneNumber.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; ddo-char-set: 1"
+        Me.txtPhoneNumber.Tag = ""
+        Me.txtPhoneNumber.Text = "=FormatField([PrimaryHomePhone],""PhoneNumber"")"
+        Me.txtPhoneNumber.Top = 0.02083333!
+        Me.txtPhoneNumber.Width = 0.8534722!
+        '
+        'txtAddress
+        '
+        Me.txtAddress.CanGrow = False
+        Me.txtAddress.DataField = "Address"
+        Me.txtAddress.Height = 0.1666667!
+        Me.txtAddress.Left = 4.5!
+        Me.txtAddress.Name = "txtAddress"
+        Me.txtAddress.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left; white-space: nowrap"
+        Me.txtAddress.Tag = ""
+        Me.txtAddress.Text = "=[Address1] & "" "" & [Address2] & "", "" & [City] & "", "" & [State] & "" "" & FormatF" &
+    "ield([ZipCode],""ZipCode"")"
+        Me.txtAddress.Top = 0.02083333!
+        Me.txtAddress.Width = 3.208333!
+        '
+        'txtCounter
+        '
+        Me.txtCounter.DataField = "ChildID"
+        Me.txtCounter.Height = 0.1666667!
+        Me.txtCounter.Left = 0.04166667!
+        Me.txtCounter.Name = "txtCounter"
+        Me.txtCounter.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" &
+    "-align: left"
+        Me.txtCounter.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.txtCounter.SummaryGroup = "ClassroomIDHeader"
+        Me.txtCounter.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
+        Me.txtCounter.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.txtCounter.Tag = ""
+        Me.txtCounter.Text = "=1"
+        Me.txtCounter.Top = 0.02083333!
+        Me.txtCounter.Width = 0.3743055!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.BackColor = System.Drawing.Color.White
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line32, Me.ReportInfo1, Me.ReportInfo2, Me.Label119})
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'Line32
+        '
+        Me.Line32.Height = 0.0!
+        Me.Line32.Left = 0.0!
+        Me.Line32.LineWeight = 0.0!
+        Me.Line32.Name = "Line32"
+        Me.Line32.Tag = ""
+        Me.Line32.Top = 0.0!
+        Me.Line32.Width = 9.958333!
+        Me.Line32.X1 = 0.0!
+        Me.Line32.X2 = 9.958333!
+        Me.Line32.Y1 = 0.0!
+        Me.Line32.Y2 = 0.0!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.CanShrink = True
+        Me.ReportInfo1.FormatString = "{RunDateTime:M/d/yyyy h:mm tt}"
+        Me.ReportInfo1.Height = 0.2!
+        Me.ReportInfo1.Left = 0.0002999306!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f" &
+    "ont-weight: normal"
+        Me.ReportInfo1.Top = 0.05!
+        Me.ReportInfo1.Width = 3.1667!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.CanShrink = True
+        Me.ReportInfo2.FormatString = "Page {PageNumber} of {PageCount}"
+        Me.ReportInfo2.Height = 0.2!
+        Me.ReportInfo2.Left = 6.781!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f" &
+    "ont-weight: normal; text-align: right"
+        Me.ReportInfo2.Top = 0.05!
+        Me.ReportInfo2.Width = 3.125!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.BackColor = System.Drawing.Color.White
+        Me.ReportHeader.CanGrow = False
+        Me.ReportHeader.Height = 0.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.BackColor = System.Drawing.Color.White
+        Me.ReportFooter.CanGrow = False
+        Me.ReportFooter.Height = 0.0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'WeekStartHeader
+        '
+        Me.WeekStartHeader.BackColor = System.Drawing.Color.White
+        Me.WeekStartHeader.CanGrow = False
+        Me.WeekStartHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtProvider, Me.Label231, Me.txtSemester, Me.txtSemesterYear, Me.txtDateRange, Me.txtWeekStop, Me.Label300})
+        Me.WeekStartHeader.DataField = "WeekStart"
+        Me.WeekStartHeader.GroupKeepTogether = GrapeCity.ActiveReports.SectionReportModel.GroupKeepTogether.All
+        Me.WeekStartHeader.Height = 0.6666667!
+        Me.WeekStartHeader.Name = "WeekStartHeader"
+        Me.WeekStartHeader.RepeatStyle = GrapeCity.ActiveReports.SectionReportModel.RepeatStyle.OnPage
+        '
+        'txtProvider
+        '
+        Me.txtProvider.DataField = "ProviderName"
+        Me.txtProvider.Height = 0.2083333!
+        Me.txtProvider.Left = 0.04166667!
+        Me.txtProvider.Name = "txtProvider"
+        Me.txtProvider.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.txtProvider.Tag = ""
+        Me.txtProvider.Text = "ProviderName"
+        Me.txtProvider.Top = 0.2083333!
+        Me.txtProvider.Width = 9.916667!
+        '
+        'Label231
+        '
+        Me.Label231.Height = 0.2083333!
+        Me.Label231.HyperLink = Nothing
+        Me.Label231.Left = 0.04166667!
+        Me.Label231.Name = "Label231"
+        Me.Label231.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: center"
+        Me.Label231.Tag = ""
+        Me.Label231.Text = "ROSTER"
+        Me.Label231.Top = 0.0!
+        Me.Label231.Width = 9.916667!
+        '
+        'txtSemester
+        '
+        Me.txtSemester.DataField = "Semester"
+        Me.txtSemester.Height = 0.2083333!
+        Me.txtSemester.Left = 4.520833!
+        Me.txtSemester.Name = "txtSemester"
+        Me.txtSemester.Style = "background-color: White; color: Black; font-weight: bold; text-align: center"
+        Me.txtSemester.Tag = ""
+        Me.txtSemester.Text = "Semester"
+        Me.txtSemester.Top = 0.4166667!
+        Me.txtSemester.Width = 0.4791667!
+        '
+        'txtSemesterYear
+        '
+        Me.txtSemesterYear.DataField = "SemesterYear"
+        Me.txtSemesterYear.Height = 0.2083333!
+        Me.txtSemesterYear.Left = 5.0!
+        Me.txtSemesterYear.Name = "txtSemesterYear"
+        Me.txtSemesterYear.Style = "background-color: White; color: Black; font-weight: bold; text-align: left"
+        Me.txtSemesterYear.Tag = ""
+        Me.txtSemesterYear.Text = "SemesterYear"
+        Me.txtSemesterYear.Top = 0.4166667!
+        Me.txtSemesterYear.Width = 0.4583333!
+        '
+        'txtDateRange
+        '
+        Me.txtDateRange.DataField = "WeekStart"
+        Me.txtDateRange.Height = 0.2083333!
+        Me.txtDateRange.Left = 0.04166667!
+        Me.txtDateRange.Name = "txtDateRange"
+        Me.txtDateRange.Style = "background-color: White; color: Black; font-weight: normal; text-align: left"
+        Me.txtDateRange.Tag = ""
+        Me.txtDateRange.Text = "WeekStart"
+        Me.txtDateRange.Top = 0.0!
+        Me.txtDateRange.Width = 0.75!
+        '
+        'txtWeekStop
+        '
+        Me.txtWeekStop.DataField = "WeekStop"
+        Me.txtWeekStop.Height = 0.2083333!
+        Me.txtWeekStop.Left = 1.104167!
+        Me.txtWeekStop.Name = "txtWeekStop"
+        Me.txtWeekStop.Style = "background-color: White; color: Black; font-weight: normal; text-align: left"
+        Me.txtWeekStop.Tag = ""
+        Me.txtWeekStop.Text = "WeekStop"
+        Me.txtWeekStop.Top = 0.0!
+        Me.txtWeekStop.Width = 0.75!
+        '
+        'Label300
+        '
+        Me.Label300.Height = 0.1666667!
+        Me.Label300.HyperLink = Nothing
+        Me.Label300.Left = 0.8333333!
+        Me.Label300.Name = "Label300"
+        Me.Label300.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label300.Tag = ""
+        Me.Label300.Text = "To"
+        Me.Label300.Top = 0.02083333!
+        Me.Label300.Width = 0.2083333!
+        '
+        'WeekStartFooter
+        '
+        Me.WeekStartFooter.BackColor = System.Drawing.Color.White
+        Me.WeekStartFooter.CanGrow = False
+        Me.WeekStartFooter.Height = 0.0!
+        Me.WeekStartFooter.KeepTogether = True
+        Me.WeekStartFooter.Name = "WeekStartFooter"
+        Me.WeekStartFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
+        '
+        'ClassroomIDHeader
+        '
+        Me.ClassroomIDHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.TextBox2, Me.Label3, Me.Label2, Me.Label5, Me.Line1, Me.Label1, Me.Label4, Me.Label6, Me.Label7, Me.Label8})
+        Me.ClassroomIDHeader.DataField = "ClassroomID"
+        Me.ClassroomIDHeader.Height = 0.58419!
+        Me.ClassroomIDHeader.Name = "ClassroomIDHeader"
+        '
+        'TextBox2
+        '
+        Me.TextBox2.CanGrow = False
+        Me.TextBox2.DataField = "Classname"
+        Me.TextBox2.Height = 0.2083!
+        Me.TextBox2.Left = 0.0417!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Style = "background-color: White; color: Black; font-size: 10pt; font-weight: bold; text-" &
+    "align: left"
+        Me.TextBox2.Tag = ""
+        Me.TextBox2.Text = "ClassName"
+        Me.TextBox2.Top = 0.0!
+        Me.TextBox2.Width = 4.1667!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.1979!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 2.0833!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: center"
+        Me.Label3.Tag = ""
+        Me.Label3.Text = "DOB"
+        Me.Label3.Top = 0.3854!
+        Me.Label3.Width = 0.3646!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1667!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 0.0417!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label2.Tag = ""
+        Me.Label2.Text = "Child Name"
+        Me.Label2.Top = 0.3854!
+        Me.Label2.Width = 1.875!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.1667!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 2.7924!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label5.Tag = ""
+        Me.Label5.Text = "Family Name"
+        Me.Label5.Top = 0.3854!
+        Me.Label5.Width = 1.25!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.0!
+        Me.Line1.Left = 0.0!
+        Me.Line1.LineWeight = 0.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Tag = ""
+        Me.Line1.Top = 0.5521!
+        Me.Line1.Width = 9.916667!
+        Me.Line1.X1 = 0.0!
+        Me.Line1.X2 = 9.916667!
+        Me.Line1.Y1 = 0.5521!
+        Me.Line1.Y2 = 0.5521!
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.19879!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 4.5!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label1.Tag = ""
+        Me.Label1.Text = "Address"
+        Me.Label1.Top = 0.3854!
+        Me.Label1.Width = 2.1146!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1979!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 7.7083!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label4.Tag = ""
+        Me.Label4.Text = "Phone No."
+        Me.Label4.Top = 0.3854!
+        Me.Label4.Width = 0.8333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1979!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 8.5625!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label6.Tag = ""
+        Me.Label6.Text = "Start Date"
+        Me.Label6.Top = 0.3854!
+        Me.Label6.Width = 0.7083!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1979!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 9.2708!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label7.Tag = ""
+        Me.Label7.Text = "Stop Date"
+        Me.Label7.Top = 0.3854!
+        Me.Label7.Width = 0.7083!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1979!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 8.9063!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "Schedule"
+        Me.Label8.Top = 0.1875!
+        Me.Label8.Width = 0.7083!
+        '
+        'ClassroomIDFooter
+        '
+        Me.ClassroomIDFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Shape2, Me.Line2, Me.Shape1, Me.Shape3, Me.Label9, Me.TextBox1, Me.Line3})
+        Me.ClassroomIDFooter.Height = 0.4374667!
+        Me.ClassroomIDFooter.Name = "ClassroomIDFooter"
+        Me.ClassroomIDFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
+        '
+        'Shape2
+        '
+        Me.Shape2.BackColor = System.Drawing.Color.White
+        Me.Shape2.Height = 0.1667!
+        Me.Shape2.Left = 0.0!
+        Me.Shape2.LineColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.Shape2.LineWeight = 0.0!
+        Me.Shape2.Name = "Shape2"
+        Me.Shape2.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!, Nothing, Nothing, Nothing, Nothing)
+        Me.Shape2.Top = 0.0625!
+        Me.Shape2.Width = 2.375!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0.0!
+        Me.Line2.Left = 0.0!
+        Me.Line2.LineWeight = 0.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Tag = ""
+        Me.Line2.Top = 0.0!
+        Me.Line2.Width = 9.916667!
+        Me.Line2.X1 = 0.0!
+        Me.Line2.X2 = 9.916667!
+        Me.Line2.Y1 = 0.0!
+        Me.Line2.Y2 = 0.0!
+        '
+        'Shape1
+        '
+        Me.Shape1.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Shape1.Height = 0.198!
+        Me.Shape1.Left = 0.04259986!
+        Me.Shape1.Name = "Shape1"
+        Me.Shape1.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(10.0!, Nothing, Nothing, Nothing, Nothing)
+        Me.Shape1.Top = 0.1977333!
+        Me.Shape1.Width = 2.406!
+        '
+        'Shape3
+        '
+        Me.Shape3.BackColor = System.Drawing.Color.White
+        Me.Shape3.Height = 0.3022!
+        Me.Shape3.Left = 0.04259968!
+        Me.Shape3.Name = "Shape3"
+        Me.Shape3.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(10.0!, Nothing, Nothing, Nothing, Nothing)
+        Me.Shape3.Top = 0.04173332!
+        Me.Shape3.Width = 2.375!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1563!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 0.09359986!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left"
+        Me.Label9.Tag = ""
+        Me.Label9.Text = "Total Children:"
+        Me.Label9.Top = 0.1147333!
+        Me.Label9.Width = 1.1563!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "ChildID"
+        Me.TextBox1.Height = 0.1458!
+        Me.TextBox1.Left = 1.2496!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "color: Black; font-size: 10pt; font-weight: bold; text-align: left; ddo-char-set:" &
+    " 1"
+        Me.TextBox1.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.TextBox1.SummaryGroup = "ClassroomIDHeader"
+        Me.TextBox1.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
+        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox1.Tag = ""
+        Me.TextBox1.Text = "=Count([ChildID])"
+        Me.TextBox1.Top = 0.1147333!
+        Me.TextBox1.Width = 1.0729!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0.0!
+        Me.Line3.Left = 0.0005998611!
+        Me.Line3.LineWeight = 0.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Tag = ""
+        Me.Line3.Top = 0.04173332!
+        Me.Line3.Width = 9.978002!
+        Me.Line3.X1 = 0.0005998611!
+        Me.Line3.X2 = 9.978601!
+        Me.Line3.Y1 = 0.04173332!
+        Me.Line3.Y2 = 0.04173332!
+        '
+        'ProviderNameHeader
+        '
+        Me.ProviderNameHeader.DataField = "ProviderName"
+        Me.ProviderNameHeader.Height = 0.0!
+        Me.ProviderNameHeader.Name = "ProviderNameHeader"
+        '
+        'ProviderNameFooter
+        '
+        Me.ProviderNameFooter.Height = 0.0!
+        Me.ProviderNameFooter.Name = "ProviderNameFooter"
+        '
+        'ClassNameHeader
+        '
+        Me.ClassNameHeader.Height = 0.0!
+        Me.ClassNameHeader.Name = "ClassNameHeader"
+        '
+        'ClassNameFooter
+        '
+        Me.ClassNameFooter.Height = 0.0!
+        Me.ClassNameFooter.Name = "ClassNameFooter"
+        '
+        'Label119
+        '
+        Me.Label119.Height = 0.1666667!
+        Me.Label119.HyperLink = Nothing
+        Me.Label119.Left = 4.611309!
+        Me.Label119.Name = "Label119"
+        Me.Label119.Style = "color: Black; font-family: Times New Roman; font-size: 9pt; font-style: italic; f" &
+    "ont-weight: normal; text-align: left"
+        Me.Label119.Tag = ""
+        Me.Label119.Text = "CARE"
+        Me.Label119.Top = 0.04166666!
+        Me.Label119.Width = 0.7565833!
+        '
+        'RosterReport_ChildListing
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportUser\Documents\CAREReport" &
+            "2000(5.18p1).mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptRoster]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Bottom = 0.25!
+        Me.PageSettings.Margins.Left = 0.5!
+        Me.PageSettings.Margins.Right = 0.5!
+        Me.PageSettings.Margins.Top = 0.25!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 9.9792!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.ProviderNameHeader)
+        Me.Sections.Add(Me.WeekStartHeader)
+        Me.Sections.Add(Me.ClassNameHeader)
+        Me.Sections.Add(Me.ClassroomIDHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.ClassroomIDFooter)
+        Me.Sections.Add(Me.ClassNameFooter)
+        Me.Sections.Add(Me.WeekStartFooter)
+        Me.Sections.Add(Me.ProviderNameFooter)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; f" &
+            "ont-size: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.txtChildName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtBirthDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFamilyName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStopDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtStartDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPhoneNumber, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAddress, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCounter, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProvider, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label231, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSemester, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSemesterYear, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtDateRange, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtWeekStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label300, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label119, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents txtChildName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtBirthDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtFamilyName As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Line295 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents txtStopDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtStartDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtPhoneNumber As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtAddress As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtCounter As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Friend WithEvents Line32 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents WeekStartHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Friend WithEvents txtProvider As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label231 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents txtSemester As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtSemesterYear As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtDateRange As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents txtWeekStop As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Label300 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents WeekStartFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ClassroomIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ClassroomIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents TextBox2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label5 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Shape2 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents ProviderNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ProviderNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents ClassNameHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents ClassNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Shape1 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

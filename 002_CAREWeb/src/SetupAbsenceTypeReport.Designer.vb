@@ -1,0 +1,351 @@
+Option Strict Off
+Option Explicit On
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class SetupAbsenceTypeReport
+    
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail1 As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(SetupAbsenceTypeReport))
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+        Me.lblTitle = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.lblID = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.lblDescription = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line7 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Line8 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Line9 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Detail1 = New GrapeCity.ActiveReports.SectionReportModel.Detail
+        Me.txtAbsenceTypeCode = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Text4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Text9 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Text11 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+        Me.Line16 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        Me.Label119 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        CType(Me.lblTitle, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblDescription, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtAbsenceTypeCode, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label119, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.lblTitle, Me.lblID, Me.lblDescription, Me.Line7, Me.Line8, Me.Line9, Me.Label7, Me.Label8, Me.Label10})
+        Me.PageHeader.Height = 0.9166667!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'lblTitle
+        '
+        Me.lblTitle.Height = 0.4270833!
+        Me.lblTitle.HyperLink = Nothing
+        Me.lblTitle.Left = 0.0!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Style = "color: #004080; font-size: 24pt; font-weight: bold; text-align: left"
+        Me.lblTitle.Tag = ""
+        Me.lblTitle.Text = "Absence Type Listing"
+        Me.lblTitle.Top = 0.0!
+        Me.lblTitle.Width = 4.0!
+        '
+        'lblID
+        '
+        Me.lblID.Height = 0.2395833!
+        Me.lblID.HyperLink = Nothing
+        Me.lblID.Left = 0.0!
+        Me.lblID.Name = "lblID"
+        Me.lblID.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: left"
+        Me.lblID.Tag = ""
+        Me.lblID.Text = "Code"
+        Me.lblID.Top = 0.625!
+        Me.lblID.Width = 0.46875!
+        '
+        'lblDescription
+        '
+        Me.lblDescription.Height = 0.25!
+        Me.lblDescription.HyperLink = Nothing
+        Me.lblDescription.Left = 0.5416667!
+        Me.lblDescription.Name = "lblDescription"
+        Me.lblDescription.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: left"
+        Me.lblDescription.Tag = ""
+        Me.lblDescription.Text = "Description"
+        Me.lblDescription.Top = 0.625!
+        Me.lblDescription.Width = 2.25!
+        '
+        'Line7
+        '
+        Me.Line7.Height = 0.0!
+        Me.Line7.Left = 0.0!
+        Me.Line7.LineColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Line7.LineWeight = 2.0!
+        Me.Line7.Name = "Line7"
+        Me.Line7.Tag = ""
+        Me.Line7.Top = 0.4166667!
+        Me.Line7.Width = 7.5!
+        Me.Line7.X1 = 0.0!
+        Me.Line7.X2 = 7.5!
+        Me.Line7.Y1 = 0.4166667!
+        Me.Line7.Y2 = 0.4166667!
+        '
+        'Line8
+        '
+        Me.Line8.Height = 0.0!
+        Me.Line8.Left = 0.0!
+        Me.Line8.LineColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Line8.LineWeight = 2.0!
+        Me.Line8.Name = "Line8"
+        Me.Line8.Tag = ""
+        Me.Line8.Top = 0.4583333!
+        Me.Line8.Width = 7.5!
+        Me.Line8.X1 = 0.0!
+        Me.Line8.X2 = 7.5!
+        Me.Line8.Y1 = 0.4583333!
+        Me.Line8.Y2 = 0.4583333!
+        '
+        'Line9
+        '
+        Me.Line9.Height = 0.0!
+        Me.Line9.Left = 0.0!
+        Me.Line9.LineWeight = 1.0!
+        Me.Line9.Name = "Line9"
+        Me.Line9.Tag = ""
+        Me.Line9.Top = 0.9166667!
+        Me.Line9.Width = 7.5!
+        Me.Line9.X1 = 0.0!
+        Me.Line9.X2 = 7.5!
+        Me.Line9.Y1 = 0.9166667!
+        Me.Line9.Y2 = 0.9166667!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.25!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 2.833333!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: left"
+        Me.Label7.Tag = ""
+        Me.Label7.Text = "Excused"
+        Me.Label7.Top = 0.625!
+        Me.Label7.Width = 1.25!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.25!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 2.833333!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: left"
+        Me.Label8.Tag = ""
+        Me.Label8.Text = "Excused"
+        Me.Label8.Top = 0.625!
+        Me.Label8.Width = 1.25!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.25!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 4.166667!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "color: Black; font-size: 12pt; font-weight: bold; text-align: left"
+        Me.Label10.Tag = ""
+        Me.Label10.Text = "Inactive"
+        Me.Label10.Top = 0.625!
+        Me.Label10.Width = 1.25!
+        '
+        'Detail1
+        '
+        Me.Detail1.BackColor = System.Drawing.Color.White
+        Me.Detail1.CanGrow = False
+        Me.Detail1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtAbsenceTypeCode, Me.Text4, Me.Text9, Me.Text11})
+        Me.Detail1.Height = 0.2083333!
+        Me.Detail1.KeepTogether = True
+        Me.Detail1.Name = "Detail1"
+        '
+        'txtAbsenceTypeCode
+        '
+        Me.txtAbsenceTypeCode.DataField = "AbsenceTypeCode"
+        Me.txtAbsenceTypeCode.Height = 0.1666667!
+        Me.txtAbsenceTypeCode.Left = 0.04166667!
+        Me.txtAbsenceTypeCode.Name = "txtAbsenceTypeCode"
+        Me.txtAbsenceTypeCode.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" & _
+            "-align: left"
+        Me.txtAbsenceTypeCode.Tag = ""
+        Me.txtAbsenceTypeCode.Text = "AbsenceTypeCode"
+        Me.txtAbsenceTypeCode.Top = 0.04166667!
+        Me.txtAbsenceTypeCode.Width = 0.4166667!
+        '
+        'Text4
+        '
+        Me.Text4.DataField = "AbsenceType"
+        Me.Text4.Height = 0.1666667!
+        Me.Text4.Left = 0.5416667!
+        Me.Text4.Name = "Text4"
+        Me.Text4.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" & _
+            "-align: left"
+        Me.Text4.Tag = ""
+        Me.Text4.Text = "AbsenceType"
+        Me.Text4.Top = 0.04166667!
+        Me.Text4.Width = 2.25!
+        '
+        'Text9
+        '
+        Me.Text9.DataField = "Excused"
+        Me.Text9.Height = 0.1666667!
+        Me.Text9.Left = 2.875!
+        Me.Text9.Name = "Text9"
+        Me.Text9.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" & _
+            "-align: left"
+        Me.Text9.Tag = ""
+        Me.Text9.Text = "Excused"
+        Me.Text9.Top = 0.04166667!
+        Me.Text9.Width = 0.75!
+        '
+        'Text11
+        '
+        Me.Text11.DataField = "AbsenceTypeInactive"
+        Me.Text11.Height = 0.1666667!
+        Me.Text11.Left = 4.165972!
+        Me.Text11.Name = "Text11"
+        Me.Text11.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text" & _
+            "-align: left"
+        Me.Text11.Tag = ""
+        Me.Text11.Text = "AbsenceTypeInactive"
+        Me.Text11.Top = 0.04166667!
+        Me.Text11.Width = 0.75!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.BackColor = System.Drawing.Color.White
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line16, Me.ReportInfo2, Me.ReportInfo1, Me.Label119})
+        Me.PageFooter.Height = 0.292!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'Line16
+        '
+        Me.Line16.Height = 0.0!
+        Me.Line16.Left = 0.0!
+        Me.Line16.LineWeight = 0.0!
+        Me.Line16.Name = "Line16"
+        Me.Line16.Tag = ""
+        Me.Line16.Top = 0.0!
+        Me.Line16.Width = 7.499306!
+        Me.Line16.X1 = 0.0!
+        Me.Line16.X2 = 7.499306!
+        Me.Line16.Y1 = 0.0!
+        Me.Line16.Y2 = 0.0!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.CanShrink = True
+        Me.ReportInfo2.FormatString = "Page {PageNumber} of {PageCount}"
+        Me.ReportInfo2.Height = 0.2!
+        Me.ReportInfo2.Left = 4.437!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f" & _
+            "ont-weight: normal; text-align: right"
+        Me.ReportInfo2.Top = 0.09200001!
+        Me.ReportInfo2.Width = 2.0!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.CanShrink = True
+        Me.ReportInfo1.FormatString = "{RunDateTime:M/d/yyyy h:mm tt}"
+        Me.ReportInfo1.Height = 0.2!
+        Me.ReportInfo1.Left = 0.0!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f" & _
+            "ont-weight: normal"
+        Me.ReportInfo1.Top = 0.09200001!
+        Me.ReportInfo1.Width = 1.885!
+        '
+        'Label119
+        '
+        Me.Label119.Height = 0.1666667!
+        Me.Label119.HyperLink = Nothing
+        Me.Label119.Left = 2.871708!
+        Me.Label119.Name = "Label119"
+        Me.Label119.Style = "color: Black; font-family: Times New Roman; font-size: 9pt; font-style: italic; f" & _
+            "ont-weight: normal; text-align: left"
+        Me.Label119.Tag = ""
+        Me.Label119.Text = "CARE"
+        Me.Label119.Top = 0.06266666!
+        Me.Label119.Width = 0.7565833!
+        '
+        'SetupAbsenceTypeReport
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ZalbeTo\Documents\CARERepo" & _
+            "rt2000(5.18p1).mdb"
+        OleDBDataSource1.SQL = "Select * from [qfrmSetupAbsenceType_lst]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.PaperHeight = 11.0!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.Script = "/*Option Compare Database" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Option Explicit" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Private Sub Report_Close()" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    DoCmd.Restore" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "End " & _
+            "Sub" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Private Sub Report_Open(Cancel As Integer)" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "    DoCmd.Maximize" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "End Su*/"
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail1)
+        Me.Sections.Add(Me.PageFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-size" & _
+                    ": 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: ita" & _
+                    "lic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.lblTitle, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblDescription, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtAbsenceTypeCode, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label119, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Friend WithEvents txtAbsenceTypeCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text11 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents lblTitle As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents lblID As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents lblDescription As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line7 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Line9 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Friend WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Friend WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents Label119 As GrapeCity.ActiveReports.SectionReportModel.Label
+End Class

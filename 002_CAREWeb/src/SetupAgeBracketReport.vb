@@ -1,0 +1,5 @@
+''' <summary>
+''' Layout, data source and sections are all set in InitializeComponent.
+''' </summary>
+Public Class SetupAgeBracketReport
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class SetupDirectDepositAccountTypeReport
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Rows bind the HoliDate and Holiday fields of qlkpHoliday_Format.
+''' </summary>
+Public Class SetupHolidayReport
+
+End Class

@@ -1,0 +1,2708 @@
+Partial Public Class VoucherHistoryReport_Payee
+    Inherits GrapeCity.ActiveReports.SectionReport
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(VoucherHistoryReport_Payee))
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.ProgramID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.LedgerDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PaymentTypeID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.RateTypeID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.CareTimeID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Rate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Units = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text58 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Current = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Prior = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text77 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text113 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text114 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.BatchID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.VoucherID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ChildName = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text139 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox30 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.Line44 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.Label33 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.lblTitle = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtReportDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label86 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        Me.CriteriaHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.txtVoucherDateStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label34 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label39 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtVoucherDateStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtProgramID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label40 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label41 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtVoucherNoStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label43 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label44 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtVoucherNoStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtChildID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label47 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtBatchNoStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label49 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label50 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtBatchNoStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label54 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label42 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtServStartDate = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label67 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label68 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtServDateStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label48 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtPayeeStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label71 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label72 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtPayeeStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label45 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtFiscalYearStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label46 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label51 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtFiscalYearStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtCheckNoStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label52 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label53 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtCheckNoStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtSpecialistID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label55 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtControlNoStart = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label56 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label57 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtControlNoStop = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text16 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label58 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label59 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label60 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label61 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label62 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label63 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.CriteriaFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.LabelHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label5 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label27 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label26 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label25 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label24 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label23 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label22 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label16 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label19 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label28 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label29 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label30 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label31 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.LabelFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.PayeeHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.Label36 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtTaxID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lblTaxID = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtProviderAPID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lblProviderAPID = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox11 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label35 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPayWho = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label37 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtProviderID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtFamilyID = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PayeeFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label32 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox7 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox8 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox12 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.VoucherIDHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.VoucherIDFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.TextBox13 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label38 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox14 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox15 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox16 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ProgramIDHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ProgramIDFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.TextBox17 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox18 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox19 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox20 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ProgramNameHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.ProgramNameFooter = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.Label80 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Text82 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text83 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text84 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text119 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text120 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label122 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label106 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Text107 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label144 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label64 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox9 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label69 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox25 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        CType(Me.ProgramID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.LedgerDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PaymentTypeID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.RateTypeID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CareTimeID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Rate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Units, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text58, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Current, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Prior, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text77, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text113, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text114, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BatchID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.VoucherID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ChildName, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text139, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblTitle, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtReportDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label86, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtVoucherDateStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtVoucherDateStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProgramID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtVoucherNoStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label44, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtVoucherNoStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtChildID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label47, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtBatchNoStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtBatchNoStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label54, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label42, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtServStartDate, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtServDateStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPayeeStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label71, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPayeeStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFiscalYearStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFiscalYearStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCheckNoStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label53, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCheckNoStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtSpecialistID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtControlNoStart, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label56, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label57, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtControlNoStop, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label58, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtTaxID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblTaxID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderAPID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblProviderAPID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox11, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPayWho, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtProviderID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox16, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox19, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox20, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label80, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text82, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text83, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text84, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text119, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text120, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label106, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Text107, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label144, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label64, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox25, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'PageHeader
+        '
+        Me.PageHeader.BackColor = System.Drawing.Color.White
+        Me.PageHeader.Height = 0.0!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.Detail.BackColor = System.Drawing.Color.White
+        Me.Detail.CanGrow = false
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ProgramID, Me.LedgerDate, Me.PaymentTypeID, Me.RateTypeID, Me.CareTimeID, Me.Rate, Me.Units, Me.Text58, Me.Current, Me.Prior, Me.Text77, Me.Text113, Me.Text114, Me.BatchID, Me.VoucherID, Me.ChildName, Me.Text139, Me.TextBox30})
+        Me.Detail.Height = 0.1666667!
+        Me.Detail.KeepTogether = true
+        Me.Detail.Name = "Detail"
+        '
+        'ProgramID
+        '
+        Me.ProgramID.CanGrow = false
+        Me.ProgramID.DataField = "ProgramName"
+        Me.ProgramID.Height = 0.1666667!
+        Me.ProgramID.Left = 3.416667!
+        Me.ProgramID.Name = "ProgramID"
+        Me.ProgramID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.ProgramID.Tag = ""
+        Me.ProgramID.Text = "ProgramName"
+        Me.ProgramID.Top = 0.0!
+        Me.ProgramID.Width = 0.875!
+        '
+        'LedgerDate
+        '
+        Me.LedgerDate.CanGrow = false
+        Me.LedgerDate.DataField = "LedgerDate"
+        Me.LedgerDate.Height = 0.1666667!
+        Me.LedgerDate.Left = 0.9375!
+        Me.LedgerDate.Name = "LedgerDate"
+        Me.LedgerDate.OutputFormat = "M/d/yy"
+        Me.LedgerDate.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.LedgerDate.Tag = ""
+        Me.LedgerDate.Text = "LedgerDate"
+        Me.LedgerDate.Top = 0.0!
+        Me.LedgerDate.Width = 0.5208333!
+        '
+        'PaymentTypeID
+        '
+        Me.PaymentTypeID.CanGrow = false
+        Me.PaymentTypeID.DataField = "PaymentType"
+        Me.PaymentTypeID.Height = 0.1666667!
+        Me.PaymentTypeID.Left = 5.427083!
+        Me.PaymentTypeID.Name = "PaymentTypeID"
+        Me.PaymentTypeID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.PaymentTypeID.Tag = ""
+        Me.PaymentTypeID.Text = "PaymentType"
+        Me.PaymentTypeID.Top = 0.0!
+        Me.PaymentTypeID.Width = 0.5833333!
+        '
+        'RateTypeID
+        '
+        Me.RateTypeID.CanGrow = false
+        Me.RateTypeID.DataField = "RateType"
+        Me.RateTypeID.Height = 0.1666667!
+        Me.RateTypeID.Left = 6.010417!
+        Me.RateTypeID.Name = "RateTypeID"
+        Me.RateTypeID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.RateTypeID.Tag = ""
+        Me.RateTypeID.Text = "RateType"
+        Me.RateTypeID.Top = 0.0!
+        Me.RateTypeID.Width = 0.5!
+        '
+        'CareTimeID
+        '
+        Me.CareTimeID.CanGrow = false
+        Me.CareTimeID.DataField = "CareTime"
+        Me.CareTimeID.Height = 0.1666667!
+        Me.CareTimeID.Left = 6.5!
+        Me.CareTimeID.Name = "CareTimeID"
+        Me.CareTimeID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.CareTimeID.Tag = ""
+        Me.CareTimeID.Text = "CareTime"
+        Me.CareTimeID.Top = 0.0!
+        Me.CareTimeID.Width = 0.3333333!
+        '
+        'Rate
+        '
+        Me.Rate.CanGrow = false
+        Me.Rate.DataField = "Rate"
+        Me.Rate.Height = 0.1666667!
+        Me.Rate.Left = 7.25!
+        Me.Rate.Name = "Rate"
+        Me.Rate.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Rate.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Rate.Tag = ""
+        Me.Rate.Text = "Rate"
+        Me.Rate.Top = 0.0!
+        Me.Rate.Width = 0.5!
+        '
+        'Units
+        '
+        Me.Units.CanGrow = false
+        Me.Units.DataField = "Units"
+        Me.Units.Height = 0.1666667!
+        Me.Units.Left = 6.84375!
+        Me.Units.Name = "Units"
+        Me.Units.OutputFormat = "#,##0"
+        Me.Units.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Units.Tag = ""
+        Me.Units.Text = "Units"
+        Me.Units.Top = 0.0!
+        Me.Units.Width = 0.375!
+        '
+        'Text58
+        '
+        Me.Text58.CanGrow = false
+        Me.Text58.DataField = "Total"
+        Me.Text58.Height = 0.1666667!
+        Me.Text58.Left = 9.625!
+        Me.Text58.Name = "Text58"
+        Me.Text58.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Text58.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.Text58.Tag = ""
+        Me.Text58.Text = "Total"
+        Me.Text58.Top = 0.0!
+        Me.Text58.Width = 0.875!
+        '
+        'Current
+        '
+        Me.Current.CanGrow = false
+        Me.Current.DataField = "CurrentTotal"
+        Me.Current.Height = 0.1666667!
+        Me.Current.Left = 8.708333!
+        Me.Current.Name = "Current"
+        Me.Current.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Current.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.Current.Tag = ""
+        Me.Current.Text = "CurrentTotal"
+        Me.Current.Top = 0.0!
+        Me.Current.Width = 0.875!
+        '
+        'Prior
+        '
+        Me.Prior.CanGrow = false
+        Me.Prior.DataField = "PriorTotal"
+        Me.Prior.Height = 0.1666667!
+        Me.Prior.Left = 7.791667!
+        Me.Prior.Name = "Prior"
+        Me.Prior.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Prior.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right"
+        Me.Prior.Tag = ""
+        Me.Prior.Text = "PriorTotal"
+        Me.Prior.Top = 0.0!
+        Me.Prior.Width = 0.875!
+        '
+        'Text77
+        '
+        Me.Text77.CanGrow = false
+        Me.Text77.DataField = "ChildID"
+        Me.Text77.Height = 0.1666667!
+        Me.Text77.Left = 1.916667!
+        Me.Text77.Name = "Text77"
+        Me.Text77.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Text77.Tag = ""
+        Me.Text77.Text = "ChildID"
+        Me.Text77.Top = 0.0!
+        Me.Text77.Width = 0.375!
+        '
+        'Text113
+        '
+        Me.Text113.CanGrow = false
+        Me.Text113.DataField = "StartDate"
+        Me.Text113.Height = 0.1666667!
+        Me.Text113.Left = 4.354167!
+        Me.Text113.Name = "Text113"
+        Me.Text113.OutputFormat = "M/d/yy"
+        Me.Text113.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Text113.Tag = ""
+        Me.Text113.Text = "StartDate"
+        Me.Text113.Top = 0.0!
+        Me.Text113.Width = 0.5625!
+        '
+        'Text114
+        '
+        Me.Text114.CanGrow = false
+        Me.Text114.DataField = "StopDate"
+        Me.Text114.Height = 0.1666667!
+        Me.Text114.Left = 4.916667!
+        Me.Text114.Name = "Text114"
+        Me.Text114.OutputFormat = "M/d/yy"
+        Me.Text114.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Text114.Tag = ""
+        Me.Text114.Text = "StopDate"
+        Me.Text114.Top = 0.0!
+        Me.Text114.Width = 0.5!
+        '
+        'BatchID
+        '
+        Me.BatchID.CanGrow = false
+        Me.BatchID.DataField = "BatchID"
+        Me.BatchID.Height = 0.1666667!
+        Me.BatchID.Left = 0.08333334!
+        Me.BatchID.Name = "BatchID"
+        Me.BatchID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.BatchID.Tag = ""
+        Me.BatchID.Text = "BatchID"
+        Me.BatchID.Top = 0.0!
+        Me.BatchID.Width = 0.3333333!
+        '
+        'VoucherID
+        '
+        Me.VoucherID.CanGrow = false
+        Me.VoucherID.DataField = "VoucherID"
+        Me.VoucherID.Height = 0.1666667!
+        Me.VoucherID.Left = 0.4270833!
+        Me.VoucherID.Name = "VoucherID"
+        Me.VoucherID.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.VoucherID.Tag = ""
+        Me.VoucherID.Text = "VoucherID"
+        Me.VoucherID.Top = 0.0!
+        Me.VoucherID.Width = 0.4895833!
+        '
+        'ChildName
+        '
+        Me.ChildName.CanGrow = false
+        Me.ChildName.DataField = "ChildName"
+        Me.ChildName.Height = 0.1666667!
+        Me.ChildName.Left = 2.333333!
+        Me.ChildName.Name = "ChildName"
+        Me.ChildName.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.ChildName.Tag = ""
+        Me.ChildName.Text = "ChildName"
+        Me.ChildName.Top = 0.0!
+        Me.ChildName.Width = 1.041667!
+        '
+        'Text139
+        '
+        Me.Text139.CanGrow = false
+        Me.Text139.DataField = "CheckNumber"
+        Me.Text139.Height = 0.1666667!
+        Me.Text139.Left = 1.458333!
+        Me.Text139.Name = "Text139"
+        Me.Text139.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Text139.Tag = ""
+        Me.Text139.Text = "CheckNumber"
+        Me.Text139.Top = 0.0!
+        Me.Text139.Width = 0.4583333!
+        '
+        'TextBox30
+        '
+        Me.TextBox30.CanGrow = false
+        Me.TextBox30.DataField = "ChildTotal"
+        Me.TextBox30.Height = 0.1666667!
+        Me.TextBox30.Left = 0.0!
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Style = "background-color: LightBlue; color: Black; font-size: 8pt; font-weight: bold; te"& _
+            "xt-align: left"
+        Me.TextBox30.Tag = ""
+        Me.TextBox30.Text = "ChildTotal"
+        Me.TextBox30.Top = 0.0!
+        Me.TextBox30.Visible = false
+        Me.TextBox30.Width = 0.5!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.BackColor = System.Drawing.Color.White
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line44, Me.ReportInfo1, Me.ReportInfo2, Me.Label33})
+        Me.PageFooter.Height = 0.375!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'Line44
+        '
+        Me.Line44.Height = 0.0!
+        Me.Line44.Left = 0.04166667!
+        Me.Line44.LineColor = System.Drawing.Color.Silver
+        Me.Line44.LineWeight = 3.0!
+        Me.Line44.Name = "Line44"
+        Me.Line44.Tag = ""
+        Me.Line44.Top = 0.1666667!
+        Me.Line44.Width = 10.45833!
+        Me.Line44.X1 = 0.04166667!
+        Me.Line44.X2 = 10.5!
+        Me.Line44.Y1 = 0.1666667!
+        Me.Line44.Y2 = 0.1666667!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.CanShrink = true
+        Me.ReportInfo1.FormatString = "{RunDateTime:M/d/yyyy h:mm tt}"
+        Me.ReportInfo1.Height = 0.2!
+        Me.ReportInfo1.Left = 0.0417!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f"& _
+            "ont-weight: normal"
+        Me.ReportInfo1.Top = 0.1667!
+        Me.ReportInfo1.Width = 3.1667!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.CanShrink = true
+        Me.ReportInfo2.FormatString = "Page {PageNumber} of {PageCount}"
+        Me.ReportInfo2.Height = 0.2083!
+        Me.ReportInfo2.Left = 6.333!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-style: italic; f"& _
+            "ont-weight: normal; text-align: right"
+        Me.ReportInfo2.Top = 0.1667!
+        Me.ReportInfo2.Width = 4.1667!
+        '
+        'Label33
+        '
+        Me.Label33.Height = 0.1667!
+        Me.Label33.HyperLink = Nothing
+        Me.Label33.Left = 0.021!
+        Me.Label33.Name = "Label33"
+        Me.Label33.Style = "color: Black; font-family: Times New Roman; font-size: 9pt; font-style: italic; f"& _
+            "ont-weight: normal; text-align: center; text-decoration: none"
+        Me.Label33.Tag = ""
+        Me.Label33.Text = "CARE"
+        Me.Label33.Top = 0.165!
+        Me.Label33.Width = 10.458!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.BackColor = System.Drawing.Color.White
+        Me.ReportHeader.CanGrow = false
+        Me.ReportHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.lblTitle, Me.txtReportDate, Me.Label86})
+        Me.ReportHeader.Height = 0.4583333!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'lblTitle
+        '
+        Me.lblTitle.Height = 0.375!
+        Me.lblTitle.HyperLink = Nothing
+        Me.lblTitle.Left = 0.08333334!
+        Me.lblTitle.Name = "lblTitle"
+        Me.lblTitle.Style = "background-color: White; color: Navy; font-size: 20pt; font-weight: bold; text-al"& _
+            "ign: left"
+        Me.lblTitle.Tag = ""
+        Me.lblTitle.Text = "Voucher History Detail by Payee"
+        Me.lblTitle.Top = 0.04166667!
+        Me.lblTitle.Width = 7.0!
+        '
+        'txtReportDate
+        '
+        Me.txtReportDate.DataField = "ReportDate"
+        Me.txtReportDate.Height = 0.2083333!
+        Me.txtReportDate.Left = 8.791667!
+        Me.txtReportDate.Name = "txtReportDate"
+        Me.txtReportDate.OutputFormat = "M/d/yyyy"
+        Me.txtReportDate.Style = "color: Black; font-weight: bold; text-align: right"
+        Me.txtReportDate.Tag = ""
+        Me.txtReportDate.Text = "ReportDate"
+        Me.txtReportDate.Top = 0.04166667!
+        Me.txtReportDate.Width = 1.041667!
+        '
+        'Label86
+        '
+        Me.Label86.Height = 0.2083333!
+        Me.Label86.HyperLink = Nothing
+        Me.Label86.Left = 8.208333!
+        Me.Label86.Name = "Label86"
+        Me.Label86.Style = "color: Navy; font-size: 11pt; font-weight: bold; text-align: left"
+        Me.Label86.Tag = ""
+        Me.Label86.Text = "As Of:"
+        Me.Label86.Top = 0.04166667!
+        Me.Label86.Width = 0.5833333!
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.BackColor = System.Drawing.Color.White
+        Me.ReportFooter.CanGrow = false
+        Me.ReportFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label80, Me.Text82, Me.Text83, Me.Text84, Me.Text119, Me.Text120, Me.Label122, Me.Label106, Me.Text107, Me.Label144, Me.Label64, Me.TextBox9, Me.Label69, Me.TextBox25})
+        Me.ReportFooter.Height = 0.3336667!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'CriteriaHeader
+        '
+        Me.CriteriaHeader.BackColor = System.Drawing.Color.White
+        Me.CriteriaHeader.CanGrow = false
+        Me.CriteriaHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtVoucherDateStart, Me.Label34, Me.Label39, Me.txtVoucherDateStop, Me.txtProgramID, Me.Label40, Me.TextBox4, Me.Label41, Me.txtVoucherNoStart, Me.Label43, Me.Label44, Me.txtVoucherNoStop, Me.txtChildID, Me.Label47, Me.txtBatchNoStart, Me.Label49, Me.Label50, Me.txtBatchNoStop, Me.TextBox6, Me.Label54, Me.Label42, Me.txtServStartDate, Me.Label67, Me.Label68, Me.txtServDateStop, Me.Label48, Me.txtPayeeStart, Me.Label71, Me.Label72, Me.txtPayeeStop, Me.Label45, Me.txtFiscalYearStart, Me.Label46, Me.Label51, Me.txtFiscalYearStop, Me.txtCheckNoStart, Me.Label52, Me.Label53, Me.txtCheckNoStop, Me.txtSpecialistID, Me.Label55, Me.txtControlNoStart, Me.Label56, Me.Label57, Me.txtControlNoStop, Me.Text16, Me.Label58, Me.Label59, Me.Label60, Me.Label61, Me.Label62, Me.Label63})
+        Me.CriteriaHeader.Height = 1.230917!
+        Me.CriteriaHeader.Name = "CriteriaHeader"
+        '
+        'txtVoucherDateStart
+        '
+        Me.txtVoucherDateStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStart.DataField = "Cri_VoucherDateStart"
+        Me.txtVoucherDateStart.Height = 0.1666667!
+        Me.txtVoucherDateStart.Left = 7.624585!
+        Me.txtVoucherDateStart.Name = "txtVoucherDateStart"
+        Me.txtVoucherDateStart.OutputFormat = "M/d/yyyy"
+        Me.txtVoucherDateStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtVoucherDateStart.Tag = "SourceCriteria=VoucherDateStart;DataType=8"
+        Me.txtVoucherDateStart.Text = "Cri_VoucherDateStart"
+        Me.txtVoucherDateStart.Top = 0.4166667!
+        Me.txtVoucherDateStart.Width = 0.8333333!
+        '
+        'Label34
+        '
+        Me.Label34.Height = 0.1666667!
+        Me.Label34.HyperLink = Nothing
+        Me.Label34.Left = 6.780836!
+        Me.Label34.Name = "Label34"
+        Me.Label34.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label34.Tag = ""
+        Me.Label34.Text = "Voucher Date:"
+        Me.Label34.Top = 0.4166667!
+        Me.Label34.Width = 0.8020833!
+        '
+        'Label39
+        '
+        Me.Label39.Height = 0.1666667!
+        Me.Label39.HyperLink = Nothing
+        Me.Label39.Left = 8.478753!
+        Me.Label39.Name = "Label39"
+        Me.Label39.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label39.Tag = ""
+        Me.Label39.Text = "to:"
+        Me.Label39.Top = 0.4166667!
+        Me.Label39.Width = 0.25!
+        '
+        'txtVoucherDateStop
+        '
+        Me.txtVoucherDateStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherDateStop.DataField = "Cri_VoucherDateStop"
+        Me.txtVoucherDateStop.Height = 0.1666667!
+        Me.txtVoucherDateStop.Left = 8.728753!
+        Me.txtVoucherDateStop.Name = "txtVoucherDateStop"
+        Me.txtVoucherDateStop.OutputFormat = "M/d/yyyy"
+        Me.txtVoucherDateStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtVoucherDateStop.Tag = "SourceCriteria=VoucherDateStop;DataType=8"
+        Me.txtVoucherDateStop.Text = "Cri_VoucherDateStop"
+        Me.txtVoucherDateStop.Top = 0.4166667!
+        Me.txtVoucherDateStop.Width = 0.8333333!
+        '
+        'txtProgramID
+        '
+        Me.txtProgramID.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramID.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramID.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramID.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtProgramID.DataField = "Cri_ProgramID"
+        Me.txtProgramID.Height = 0.1666667!
+        Me.txtProgramID.Left = 1.04125!
+        Me.txtProgramID.Name = "txtProgramID"
+        Me.txtProgramID.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtProgramID.Tag = "SourceCriteria=ProgramID;DataType=19"
+        Me.txtProgramID.Text = "Cri_ProgramID"
+        Me.txtProgramID.Top = 0.8333333!
+        Me.txtProgramID.Width = 2.458333!
+        '
+        'Label40
+        '
+        Me.Label40.Height = 0.1666667!
+        Me.Label40.HyperLink = Nothing
+        Me.Label40.Left = 0.135!
+        Me.Label40.Name = "Label40"
+        Me.Label40.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label40.Tag = ""
+        Me.Label40.Text = "Program ID:"
+        Me.Label40.Top = 0.8333333!
+        Me.Label40.Width = 0.8645833!
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox4.DataField = "Cri_FamilyID"
+        Me.TextBox4.Height = 0.1666667!
+        Me.TextBox4.Left = 1.04125!
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.TextBox4.Tag = "SourceCriteria=FamilyID;DataType=19"
+        Me.TextBox4.Text = "Cri_FamilyID"
+        Me.TextBox4.Top = 1.041667!
+        Me.TextBox4.Width = 2.458333!
+        '
+        'Label41
+        '
+        Me.Label41.Height = 0.1666667!
+        Me.Label41.HyperLink = Nothing
+        Me.Label41.Left = 0.135!
+        Me.Label41.Name = "Label41"
+        Me.Label41.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label41.Tag = ""
+        Me.Label41.Text = "Family ID:"
+        Me.Label41.Top = 1.041667!
+        Me.Label41.Width = 0.8645833!
+        '
+        'txtVoucherNoStart
+        '
+        Me.txtVoucherNoStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStart.DataField = "Cri_VoucherIDStart"
+        Me.txtVoucherNoStart.Height = 0.1666667!
+        Me.txtVoucherNoStart.Left = 4.593334!
+        Me.txtVoucherNoStart.Name = "txtVoucherNoStart"
+        Me.txtVoucherNoStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtVoucherNoStart.Tag = "SourceCriteria=VoucherIDStart;DataType=19"
+        Me.txtVoucherNoStart.Text = "Cri_VoucherIDStart"
+        Me.txtVoucherNoStart.Top = 1.041667!
+        Me.txtVoucherNoStart.Width = 0.8333333!
+        '
+        'Label43
+        '
+        Me.Label43.Height = 0.1666667!
+        Me.Label43.HyperLink = Nothing
+        Me.Label43.Left = 3.76!
+        Me.Label43.Name = "Label43"
+        Me.Label43.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label43.Tag = ""
+        Me.Label43.Text = "Voucher No:"
+        Me.Label43.Top = 1.041667!
+        Me.Label43.Width = 0.7916667!
+        '
+        'Label44
+        '
+        Me.Label44.Height = 0.1666667!
+        Me.Label44.HyperLink = Nothing
+        Me.Label44.Left = 5.426667!
+        Me.Label44.Name = "Label44"
+        Me.Label44.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label44.Tag = ""
+        Me.Label44.Text = "to:"
+        Me.Label44.Top = 1.041667!
+        Me.Label44.Width = 0.25!
+        '
+        'txtVoucherNoStop
+        '
+        Me.txtVoucherNoStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtVoucherNoStop.DataField = "Cri_VoucherIDStop"
+        Me.txtVoucherNoStop.Height = 0.1666667!
+        Me.txtVoucherNoStop.Left = 5.676667!
+        Me.txtVoucherNoStop.Name = "txtVoucherNoStop"
+        Me.txtVoucherNoStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtVoucherNoStop.Tag = "SourceCriteria=VoucherIDStop;DataType=19"
+        Me.txtVoucherNoStop.Text = "Cri_VoucherIDStop"
+        Me.txtVoucherNoStop.Top = 1.041667!
+        Me.txtVoucherNoStop.Width = 0.8333333!
+        '
+        'txtChildID
+        '
+        Me.txtChildID.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtChildID.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtChildID.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtChildID.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtChildID.DataField = "Cri_ChildID"
+        Me.txtChildID.Height = 0.1666667!
+        Me.txtChildID.Left = 4.593334!
+        Me.txtChildID.Name = "txtChildID"
+        Me.txtChildID.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtChildID.Tag = "SourceCriteria=ChildID;DataType=19"
+        Me.txtChildID.Text = "Cri_ChildID"
+        Me.txtChildID.Top = 0.2083333!
+        Me.txtChildID.Width = 0.8333333!
+        '
+        'Label47
+        '
+        Me.Label47.Height = 0.1666667!
+        Me.Label47.HyperLink = Nothing
+        Me.Label47.Left = 3.76!
+        Me.Label47.Name = "Label47"
+        Me.Label47.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label47.Tag = ""
+        Me.Label47.Text = "Child ID:"
+        Me.Label47.Top = 0.2083333!
+        Me.Label47.Width = 0.7916667!
+        '
+        'txtBatchNoStart
+        '
+        Me.txtBatchNoStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStart.DataField = "Cri_BatchIDStart"
+        Me.txtBatchNoStart.Height = 0.1666667!
+        Me.txtBatchNoStart.Left = 4.593334!
+        Me.txtBatchNoStart.Name = "txtBatchNoStart"
+        Me.txtBatchNoStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtBatchNoStart.Tag = "SourceCriteria=BatchIDStart;DataType=19"
+        Me.txtBatchNoStart.Text = "Cri_BatchIDStart"
+        Me.txtBatchNoStart.Top = 0.8333333!
+        Me.txtBatchNoStart.Width = 0.8333333!
+        '
+        'Label49
+        '
+        Me.Label49.Height = 0.1666667!
+        Me.Label49.HyperLink = Nothing
+        Me.Label49.Left = 3.76!
+        Me.Label49.Name = "Label49"
+        Me.Label49.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label49.Tag = ""
+        Me.Label49.Text = "Batch No:"
+        Me.Label49.Top = 0.8333333!
+        Me.Label49.Width = 0.7916667!
+        '
+        'Label50
+        '
+        Me.Label50.Height = 0.1666667!
+        Me.Label50.HyperLink = Nothing
+        Me.Label50.Left = 5.426667!
+        Me.Label50.Name = "Label50"
+        Me.Label50.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label50.Tag = ""
+        Me.Label50.Text = "to:"
+        Me.Label50.Top = 0.8333333!
+        Me.Label50.Width = 0.25!
+        '
+        'txtBatchNoStop
+        '
+        Me.txtBatchNoStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtBatchNoStop.DataField = "Cri_BatchIDStop"
+        Me.txtBatchNoStop.Height = 0.1666667!
+        Me.txtBatchNoStop.Left = 5.676667!
+        Me.txtBatchNoStop.Name = "txtBatchNoStop"
+        Me.txtBatchNoStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtBatchNoStop.Tag = "SourceCriteria=BatchIDStop;DataType=19"
+        Me.txtBatchNoStop.Text = "Cri_BatchIDStop"
+        Me.txtBatchNoStop.Top = 0.8333333!
+        Me.txtBatchNoStop.Width = 0.8333333!
+        '
+        'TextBox6
+        '
+        Me.TextBox6.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox6.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox6.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox6.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.TextBox6.DataField = "Cri_ProviderID"
+        Me.TextBox6.Height = 0.1666667!
+        Me.TextBox6.Left = 1.04125!
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.TextBox6.Tag = "SourceCriteria=ProviderID;DataType=19"
+        Me.TextBox6.Text = "Cri_ProviderID"
+        Me.TextBox6.Top = 0.2083333!
+        Me.TextBox6.Width = 2.458333!
+        '
+        'Label54
+        '
+        Me.Label54.Height = 0.1666667!
+        Me.Label54.HyperLink = Nothing
+        Me.Label54.Left = 0.135!
+        Me.Label54.Name = "Label54"
+        Me.Label54.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label54.Tag = ""
+        Me.Label54.Text = "Provider ID:"
+        Me.Label54.Top = 0.2083333!
+        Me.Label54.Width = 0.8645833!
+        '
+        'Label42
+        '
+        Me.Label42.Height = 0.1666667!
+        Me.Label42.HyperLink = Nothing
+        Me.Label42.Left = 3.76!
+        Me.Label42.Name = "Label42"
+        Me.Label42.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label42.Tag = ""
+        Me.Label42.Text = "Payment Type:"
+        Me.Label42.Top = 0.0!
+        Me.Label42.Width = 0.8272528!
+        '
+        'txtServStartDate
+        '
+        Me.txtServStartDate.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServStartDate.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServStartDate.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServStartDate.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServStartDate.DataField = "Cri_ServDateStart"
+        Me.txtServStartDate.Height = 0.1666667!
+        Me.txtServStartDate.Left = 7.624585!
+        Me.txtServStartDate.Name = "txtServStartDate"
+        Me.txtServStartDate.OutputFormat = "M/d/yyyy"
+        Me.txtServStartDate.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtServStartDate.Tag = "SourceCriteria=ServDateStart;DataType=8"
+        Me.txtServStartDate.Text = "Cri_ServDateStart"
+        Me.txtServStartDate.Top = 0.625!
+        Me.txtServStartDate.Width = 0.8333333!
+        '
+        'Label67
+        '
+        Me.Label67.Height = 0.1666667!
+        Me.Label67.HyperLink = Nothing
+        Me.Label67.Left = 6.780836!
+        Me.Label67.Name = "Label67"
+        Me.Label67.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label67.Tag = ""
+        Me.Label67.Text = "Service Date:"
+        Me.Label67.Top = 0.625!
+        Me.Label67.Width = 0.8020833!
+        '
+        'Label68
+        '
+        Me.Label68.Height = 0.1666667!
+        Me.Label68.HyperLink = Nothing
+        Me.Label68.Left = 8.478753!
+        Me.Label68.Name = "Label68"
+        Me.Label68.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label68.Tag = ""
+        Me.Label68.Text = "to:"
+        Me.Label68.Top = 0.625!
+        Me.Label68.Width = 0.25!
+        '
+        'txtServDateStop
+        '
+        Me.txtServDateStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServDateStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServDateStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServDateStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtServDateStop.DataField = "Cri_ServDateStop"
+        Me.txtServDateStop.Height = 0.1666667!
+        Me.txtServDateStop.Left = 8.728753!
+        Me.txtServDateStop.Name = "txtServDateStop"
+        Me.txtServDateStop.OutputFormat = "M/d/yyyy"
+        Me.txtServDateStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtServDateStop.Tag = "SourceCriteria=ServDateStop;DataType=8"
+        Me.txtServDateStop.Text = "Cri_ServDateStop"
+        Me.txtServDateStop.Top = 0.625!
+        Me.txtServDateStop.Width = 0.8333333!
+        '
+        'Label48
+        '
+        Me.Label48.Height = 0.1666667!
+        Me.Label48.HyperLink = Nothing
+        Me.Label48.Left = 0.135!
+        Me.Label48.Name = "Label48"
+        Me.Label48.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label48.Tag = ""
+        Me.Label48.Text = "Division:"
+        Me.Label48.Top = 0.0!
+        Me.Label48.Width = 0.8645833!
+        '
+        'txtPayeeStart
+        '
+        Me.txtPayeeStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStart.DataField = "Cri_PayeeStart"
+        Me.txtPayeeStart.Height = 0.1666667!
+        Me.txtPayeeStart.Left = 4.593334!
+        Me.txtPayeeStart.Name = "txtPayeeStart"
+        Me.txtPayeeStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtPayeeStart.Tag = "SourceCriteria=PayeeStart;DataType=10"
+        Me.txtPayeeStart.Text = "Cri_PayeeStart"
+        Me.txtPayeeStart.Top = 0.625!
+        Me.txtPayeeStart.Width = 0.8333333!
+        '
+        'Label71
+        '
+        Me.Label71.Height = 0.1666667!
+        Me.Label71.HyperLink = Nothing
+        Me.Label71.Left = 3.76!
+        Me.Label71.Name = "Label71"
+        Me.Label71.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label71.Tag = ""
+        Me.Label71.Text = "Payee:"
+        Me.Label71.Top = 0.625!
+        Me.Label71.Width = 0.7916667!
+        '
+        'Label72
+        '
+        Me.Label72.Height = 0.1666667!
+        Me.Label72.HyperLink = Nothing
+        Me.Label72.Left = 5.426667!
+        Me.Label72.Name = "Label72"
+        Me.Label72.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label72.Tag = ""
+        Me.Label72.Text = "to:"
+        Me.Label72.Top = 0.625!
+        Me.Label72.Width = 0.25!
+        '
+        'txtPayeeStop
+        '
+        Me.txtPayeeStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtPayeeStop.DataField = "Cri_PayeeStop"
+        Me.txtPayeeStop.Height = 0.1666667!
+        Me.txtPayeeStop.Left = 5.676667!
+        Me.txtPayeeStop.Name = "txtPayeeStop"
+        Me.txtPayeeStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtPayeeStop.Tag = "SourceCriteria=PayeeStop;DataType=10"
+        Me.txtPayeeStop.Text = "Cri_PayeeStop"
+        Me.txtPayeeStop.Top = 0.625!
+        Me.txtPayeeStop.Width = 0.8333333!
+        '
+        'Label45
+        '
+        Me.Label45.Height = 0.1666667!
+        Me.Label45.HyperLink = Nothing
+        Me.Label45.Left = 0.135!
+        Me.Label45.Name = "Label45"
+        Me.Label45.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label45.Tag = ""
+        Me.Label45.Text = "Provider Type:"
+        Me.Label45.Top = 0.4166667!
+        Me.Label45.Width = 0.8645833!
+        '
+        'txtFiscalYearStart
+        '
+        Me.txtFiscalYearStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStart.DataField = "Cri_FiscalStart"
+        Me.txtFiscalYearStart.Height = 0.1666667!
+        Me.txtFiscalYearStart.Left = 7.624585!
+        Me.txtFiscalYearStart.Name = "txtFiscalYearStart"
+        Me.txtFiscalYearStart.OutputFormat = "M/d/yyyy"
+        Me.txtFiscalYearStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtFiscalYearStart.Tag = "SourceCriteria=VoucherDateStart;DataType=8"
+        Me.txtFiscalYearStart.Text = "Cri_FiscalStart"
+        Me.txtFiscalYearStart.Top = 0.2083333!
+        Me.txtFiscalYearStart.Width = 0.8333333!
+        '
+        'Label46
+        '
+        Me.Label46.Height = 0.1666667!
+        Me.Label46.HyperLink = Nothing
+        Me.Label46.Left = 6.780836!
+        Me.Label46.Name = "Label46"
+        Me.Label46.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label46.Tag = ""
+        Me.Label46.Text = "Fiscal Year:"
+        Me.Label46.Top = 0.2083333!
+        Me.Label46.Width = 0.8020833!
+        '
+        'Label51
+        '
+        Me.Label51.Height = 0.1666667!
+        Me.Label51.HyperLink = Nothing
+        Me.Label51.Left = 8.478753!
+        Me.Label51.Name = "Label51"
+        Me.Label51.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label51.Tag = ""
+        Me.Label51.Text = "to:"
+        Me.Label51.Top = 0.2083333!
+        Me.Label51.Width = 0.25!
+        '
+        'txtFiscalYearStop
+        '
+        Me.txtFiscalYearStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtFiscalYearStop.DataField = "Cri_FiscalStop"
+        Me.txtFiscalYearStop.Height = 0.1666667!
+        Me.txtFiscalYearStop.Left = 8.728753!
+        Me.txtFiscalYearStop.Name = "txtFiscalYearStop"
+        Me.txtFiscalYearStop.OutputFormat = "M/d/yyyy"
+        Me.txtFiscalYearStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtFiscalYearStop.Tag = "SourceCriteria=VoucherDateStop;DataType=8"
+        Me.txtFiscalYearStop.Text = "Cri_FiscalStop"
+        Me.txtFiscalYearStop.Top = 0.2083333!
+        Me.txtFiscalYearStop.Width = 0.8333333!
+        '
+        'txtCheckNoStart
+        '
+        Me.txtCheckNoStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStart.DataField = "Cri_CheckStart"
+        Me.txtCheckNoStart.Height = 0.1666667!
+        Me.txtCheckNoStart.Left = 7.634309!
+        Me.txtCheckNoStart.Name = "txtCheckNoStart"
+        Me.txtCheckNoStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtCheckNoStart.Tag = "SourceCriteria=VoucherIDStart;DataType=19"
+        Me.txtCheckNoStart.Text = "Cri_CheckStart"
+        Me.txtCheckNoStart.Top = 0.0!
+        Me.txtCheckNoStart.Width = 0.8326389!
+        '
+        'Label52
+        '
+        Me.Label52.Height = 0.1666667!
+        Me.Label52.HyperLink = Nothing
+        Me.Label52.Left = 6.780836!
+        Me.Label52.Name = "Label52"
+        Me.Label52.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label52.Tag = ""
+        Me.Label52.Text = "Check No:"
+        Me.Label52.Top = 0.0!
+        Me.Label52.Width = 0.8020833!
+        '
+        'Label53
+        '
+        Me.Label53.Height = 0.1666667!
+        Me.Label53.HyperLink = Nothing
+        Me.Label53.Left = 8.478059!
+        Me.Label53.Name = "Label53"
+        Me.Label53.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label53.Tag = ""
+        Me.Label53.Text = "to:"
+        Me.Label53.Top = 0.0!
+        Me.Label53.Width = 0.25!
+        '
+        'txtCheckNoStop
+        '
+        Me.txtCheckNoStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtCheckNoStop.DataField = "Cri_CheckStop"
+        Me.txtCheckNoStop.Height = 0.1666667!
+        Me.txtCheckNoStop.Left = 8.728753!
+        Me.txtCheckNoStop.Name = "txtCheckNoStop"
+        Me.txtCheckNoStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.txtCheckNoStop.Tag = "SourceCriteria=VoucherIDStop;DataType=19"
+        Me.txtCheckNoStop.Text = "Cri_CheckStop"
+        Me.txtCheckNoStop.Top = 0.0!
+        Me.txtCheckNoStop.Width = 0.8430555!
+        '
+        'txtSpecialistID
+        '
+        Me.txtSpecialistID.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtSpecialistID.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtSpecialistID.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtSpecialistID.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtSpecialistID.DataField = "Cri_SpecialistID"
+        Me.txtSpecialistID.Height = 0.1666667!
+        Me.txtSpecialistID.Left = 4.593334!
+        Me.txtSpecialistID.Name = "txtSpecialistID"
+        Me.txtSpecialistID.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtSpecialistID.Tag = "SourceCriteria=SpecialistID;DataType=19"
+        Me.txtSpecialistID.Text = "Cri_SpecialistID"
+        Me.txtSpecialistID.Top = 0.4166667!
+        Me.txtSpecialistID.Width = 0.8333333!
+        '
+        'Label55
+        '
+        Me.Label55.Height = 0.1666667!
+        Me.Label55.HyperLink = Nothing
+        Me.Label55.Left = 3.76!
+        Me.Label55.Name = "Label55"
+        Me.Label55.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label55.Tag = ""
+        Me.Label55.Text = "Specialist ID:"
+        Me.Label55.Top = 0.4166667!
+        Me.Label55.Width = 0.7916667!
+        '
+        'txtControlNoStart
+        '
+        Me.txtControlNoStart.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStart.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStart.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStart.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStart.DataField = "Cri_ControlNumberStart"
+        Me.txtControlNoStart.Height = 0.1666667!
+        Me.txtControlNoStart.Left = 7.634309!
+        Me.txtControlNoStart.Name = "txtControlNoStart"
+        Me.txtControlNoStart.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtControlNoStart.Tag = "SourceCriteria=ControlNoStart;DataType=8"
+        Me.txtControlNoStart.Text = "Cri_ControlNumberStart"
+        Me.txtControlNoStart.Top = 0.8333333!
+        Me.txtControlNoStart.Width = 0.8326389!
+        '
+        'Label56
+        '
+        Me.Label56.Height = 0.1666667!
+        Me.Label56.HyperLink = Nothing
+        Me.Label56.Left = 6.780836!
+        Me.Label56.Name = "Label56"
+        Me.Label56.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label56.Tag = ""
+        Me.Label56.Text = "Control No:"
+        Me.Label56.Top = 0.8333333!
+        Me.Label56.Width = 0.8020833!
+        '
+        'Label57
+        '
+        Me.Label57.Height = 0.1666667!
+        Me.Label57.HyperLink = Nothing
+        Me.Label57.Left = 8.478753!
+        Me.Label57.Name = "Label57"
+        Me.Label57.Style = "color: Black; font-family: Microsoft Sans Serif; font-size: 8pt; font-weight: nor"& _
+            "mal; text-align: center"
+        Me.Label57.Tag = ""
+        Me.Label57.Text = "to:"
+        Me.Label57.Top = 0.8333333!
+        Me.Label57.Width = 0.25!
+        '
+        'txtControlNoStop
+        '
+        Me.txtControlNoStop.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStop.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStop.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStop.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.txtControlNoStop.DataField = "Cri_ControlNumberStop"
+        Me.txtControlNoStop.Height = 0.1666667!
+        Me.txtControlNoStop.Left = 8.728753!
+        Me.txtControlNoStop.Name = "txtControlNoStop"
+        Me.txtControlNoStop.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-"& _
+            "size: 8pt; font-weight: normal; text-align: left"
+        Me.txtControlNoStop.Tag = "SourceCriteria=ControlNoStop;DataType=8"
+        Me.txtControlNoStop.Text = "Cri_ControlNumberStop"
+        Me.txtControlNoStop.Top = 0.8333333!
+        Me.txtControlNoStop.Width = 0.8333333!
+        '
+        'Text16
+        '
+        Me.Text16.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Text16.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Text16.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Text16.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Text16.DataField = "Cri_ProgramGroup"
+        Me.Text16.Height = 0.1666667!
+        Me.Text16.Left = 1.051667!
+        Me.Text16.Name = "Text16"
+        Me.Text16.Style = "background-color: White; color: Black; font-family: Microsoft Sans Serif; font-s"& _
+            "ize: 8pt; font-weight: normal; text-align: left"
+        Me.Text16.Tag = "SourceCriteria=ProgramID;DataType=19"
+        Me.Text16.Text = "Cri_ProgramGroup"
+        Me.Text16.Top = 0.625!
+        Me.Text16.Width = 2.458333!
+        '
+        'Label58
+        '
+        Me.Label58.Height = 0.1666667!
+        Me.Label58.HyperLink = Nothing
+        Me.Label58.Left = 0.135!
+        Me.Label58.Name = "Label58"
+        Me.Label58.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label58.Tag = ""
+        Me.Label58.Text = "Program Group:"
+        Me.Label58.Top = 0.625!
+        Me.Label58.Width = 0.8645833!
+        '
+        'Label59
+        '
+        Me.Label59.DataField = "Cri_DivisionName"
+        Me.Label59.Height = 0.2!
+        Me.Label59.HyperLink = Nothing
+        Me.Label59.Left = 1.061253!
+        Me.Label59.Name = "Label59"
+        Me.Label59.Style = ""
+        Me.Label59.Text = "Cri_DivisionName"
+        Me.Label59.Top = 0!
+        Me.Label59.Width = 2.449!
+        '
+        'Label60
+        '
+        Me.Label60.DataField = "Cri_ProviderType"
+        Me.Label60.Height = 0.2!
+        Me.Label60.HyperLink = Nothing
+        Me.Label60.Left = 1.061253!
+        Me.Label60.Name = "Label60"
+        Me.Label60.Style = ""
+        Me.Label60.Text = "Cri_ProviderType"
+        Me.Label60.Top = 0.425!
+        Me.Label60.Width = 2.449!
+        '
+        'Label61
+        '
+        Me.Label61.DataField = "Cri_PaymentType"
+        Me.Label61.Height = 0.2!
+        Me.Label61.HyperLink = Nothing
+        Me.Label61.Left = 4.603253!
+        Me.Label61.Name = "Label61"
+        Me.Label61.Style = ""
+        Me.Label61.Text = "Cri_PaymentType"
+        Me.Label61.Top = 0!
+        Me.Label61.Width = 1.907!
+        '
+        'Label62
+        '
+        Me.Label62.Height = 0.1666667!
+        Me.Label62.HyperLink = Nothing
+        Me.Label62.Left = 6.77!
+        Me.Label62.Name = "Label62"
+        Me.Label62.Style = "background-color: #666699; color: #FFFF99; font-family: Microsoft Sans Serif; fon"& _
+            "t-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label62.Tag = ""
+        Me.Label62.Text = "Provider APID:"
+        Me.Label62.Top = 1.042!
+        Me.Label62.Width = 0.8645833!
+        '
+        'Label63
+        '
+        Me.Label63.DataField = "Cri_ProviderAPID"
+        Me.Label63.Height = 0.2!
+        Me.Label63.HyperLink = Nothing
+        Me.Label63.Left = 7.635!
+        Me.Label63.Name = "Label63"
+        Me.Label63.Style = ""
+        Me.Label63.Text = "Cri_ProviderAPID"
+        Me.Label63.Top = 1.009!
+        Me.Label63.Width = 1.927!
+        '
+        'CriteriaFooter
+        '
+        Me.CriteriaFooter.Height = 0.0!
+        Me.CriteriaFooter.Name = "CriteriaFooter"
+        Me.CriteriaFooter.Visible = false
+        '
+        'LabelHeader
+        '
+        Me.LabelHeader.BackColor = System.Drawing.Color.White
+        Me.LabelHeader.CanGrow = false
+        Me.LabelHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.Label6, Me.Label2, Me.Label7, Me.Label3, Me.Label8, Me.Label4, Me.Label9, Me.Label5, Me.Label10, Me.Label11, Me.Label27, Me.Label12, Me.Label26, Me.Label13, Me.Label25, Me.Label14, Me.Label24, Me.Label15, Me.Label23, Me.Label22, Me.Label21, Me.Label16, Me.Label20, Me.Label17, Me.Label19, Me.Label18, Me.Label28, Me.Label29, Me.Label30, Me.Label31, Me.Line1})
+        Me.LabelHeader.Height = 0.4583333!
+        Me.LabelHeader.Name = "LabelHeader"
+        '
+        'Label1
+        '
+        Me.Label1.Height = 0.1667!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0.0833!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label1.Tag = "Hide=1"
+        Me.Label1.Text = "Batch"
+        Me.Label1.Top = 0.0417!
+        Me.Label1.Width = 0.375!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1667!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 0.0833!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label6.Tag = "Hide=1"
+        Me.Label6.Text = "No"
+        Me.Label6.Top = 0.2083!
+        Me.Label6.Width = 0.375!
+        '
+        'Label2
+        '
+        Me.Label2.Height = 0.1667!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 0.4688!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label2.Tag = "Hide=1"
+        Me.Label2.Text = "Voucher"
+        Me.Label2.Top = 0.0417!
+        Me.Label2.Width = 0.4896!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1667!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 0.4688!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label7.Tag = "Hide=1"
+        Me.Label7.Text = "No"
+        Me.Label7.Top = 0.2083!
+        Me.Label7.Width = 0.4896!
+        '
+        'Label3
+        '
+        Me.Label3.Height = 0.1667!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0.9375!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label3.Tag = "Hide=1"
+        Me.Label3.Text = "Voucher"
+        Me.Label3.Top = 0.0417!
+        Me.Label3.Width = 0.5625!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1667!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 0.9375!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label8.Tag = "Hide=1"
+        Me.Label8.Text = "Date"
+        Me.Label8.Top = 0.2083!
+        Me.Label8.Width = 0.5625!
+        '
+        'Label4
+        '
+        Me.Label4.Height = 0.1667!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 1.5!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label4.Tag = "Hide=1"
+        Me.Label4.Text = "Check"
+        Me.Label4.Top = 0.0417!
+        Me.Label4.Width = 0.4583!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1667!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 1.5!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label9.Tag = "Hide=1"
+        Me.Label9.Text = "No"
+        Me.Label9.Top = 0.2083!
+        Me.Label9.Width = 0.4583!
+        '
+        'Label5
+        '
+        Me.Label5.Height = 0.1667!
+        Me.Label5.HyperLink = Nothing
+        Me.Label5.Left = 3.4215!
+        Me.Label5.Name = "Label5"
+        Me.Label5.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: left"
+        Me.Label5.Tag = "Hide=1"
+        Me.Label5.Text = "Program"
+        Me.Label5.Top = 0.0417!
+        Me.Label5.Width = 0.8542!
+        '
+        'Label10
+        '
+        Me.Label10.Height = 0.1667!
+        Me.Label10.HyperLink = Nothing
+        Me.Label10.Left = 4.3542!
+        Me.Label10.Name = "Label10"
+        Me.Label10.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label10.Tag = "Hide=1"
+        Me.Label10.Text = "Service"
+        Me.Label10.Top = 0.0417!
+        Me.Label10.Width = 0.5104!
+        '
+        'Label11
+        '
+        Me.Label11.Height = 0.1667!
+        Me.Label11.HyperLink = Nothing
+        Me.Label11.Left = 4.35!
+        Me.Label11.Name = "Label11"
+        Me.Label11.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label11.Tag = "Hide=1"
+        Me.Label11.Text = "Start"
+        Me.Label11.Top = 0.2083!
+        Me.Label11.Width = 0.51!
+        '
+        'Label27
+        '
+        Me.Label27.Height = 0.1667!
+        Me.Label27.HyperLink = Nothing
+        Me.Label27.Left = 4.8646!
+        Me.Label27.Name = "Label27"
+        Me.Label27.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: center"
+        Me.Label27.Tag = "Hide=1"
+        Me.Label27.Text = "Service"
+        Me.Label27.Top = 0.0417!
+        Me.Label27.Width = 0.5938!
+        '
+        'Label12
+        '
+        Me.Label12.Height = 0.1667!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 4.86!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label12.Tag = "Hide=1"
+        Me.Label12.Text = "Stop"
+        Me.Label12.Top = 0.2083!
+        Me.Label12.Width = 0.59!
+        '
+        'Label26
+        '
+        Me.Label26.Height = 0.1667!
+        Me.Label26.HyperLink = Nothing
+        Me.Label26.Left = 5.4479!
+        Me.Label26.Name = "Label26"
+        Me.Label26.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: center"
+        Me.Label26.Tag = "Hide=1"
+        Me.Label26.Text = "Payment"
+        Me.Label26.Top = 0.0417!
+        Me.Label26.Width = 0.4896!
+        '
+        'Label13
+        '
+        Me.Label13.Height = 0.1667!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 5.448!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label13.Tag = "Hide=1"
+        Me.Label13.Text = "Type"
+        Me.Label13.Top = 0.2083!
+        Me.Label13.Width = 0.49!
+        '
+        'Label25
+        '
+        Me.Label25.Height = 0.1667!
+        Me.Label25.HyperLink = Nothing
+        Me.Label25.Left = 5.9944!
+        Me.Label25.Name = "Label25"
+        Me.Label25.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: center"
+        Me.Label25.Tag = "Hide=1"
+        Me.Label25.Text = "Rate"
+        Me.Label25.Top = 0.0417!
+        Me.Label25.Width = 0.4583!
+        '
+        'Label14
+        '
+        Me.Label14.Height = 0.1667!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 5.9896!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label14.Tag = "Hide=1"
+        Me.Label14.Text = "Type"
+        Me.Label14.Top = 0.2083!
+        Me.Label14.Width = 0.4583!
+        '
+        'Label24
+        '
+        Me.Label24.Height = 0.1667!
+        Me.Label24.HyperLink = Nothing
+        Me.Label24.Left = 6.484!
+        Me.Label24.Name = "Label24"
+        Me.Label24.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label24.Tag = "Hide=1"
+        Me.Label24.Text = "Care"
+        Me.Label24.Top = 0.0417!
+        Me.Label24.Width = 0.3333!
+        '
+        'Label15
+        '
+        Me.Label15.Height = 0.1667!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 6.4792!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label15.Tag = "Hide=1"
+        Me.Label15.Text = "Time"
+        Me.Label15.Top = 0.2083!
+        Me.Label15.Width = 0.3333!
+        '
+        'Label23
+        '
+        Me.Label23.Height = 0.1667!
+        Me.Label23.HyperLink = Nothing
+        Me.Label23.Left = 6.8438!
+        Me.Label23.Name = "Label23"
+        Me.Label23.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label23.Tag = "Hide=1"
+        Me.Label23.Text = "Units"
+        Me.Label23.Top = 0.0417!
+        Me.Label23.Width = 0.375!
+        '
+        'Label22
+        '
+        Me.Label22.Height = 0.1667!
+        Me.Label22.HyperLink = Nothing
+        Me.Label22.Left = 7.25!
+        Me.Label22.Name = "Label22"
+        Me.Label22.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label22.Tag = "Hide=1"
+        Me.Label22.Text = "Rate"
+        Me.Label22.Top = 0.0417!
+        Me.Label22.Width = 0.5!
+        '
+        'Label21
+        '
+        Me.Label21.Height = 0.1667!
+        Me.Label21.HyperLink = Nothing
+        Me.Label21.Left = 7.7965!
+        Me.Label21.Name = "Label21"
+        Me.Label21.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label21.Tag = "DetachedLabel"
+        Me.Label21.Text = "Prior"
+        Me.Label21.Top = 0.0417!
+        Me.Label21.Width = 0.875!
+        '
+        'Label16
+        '
+        Me.Label16.Height = 0.1667!
+        Me.Label16.HyperLink = Nothing
+        Me.Label16.Left = 7.7917!
+        Me.Label16.Name = "Label16"
+        Me.Label16.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label16.Tag = "DetachedLabel"
+        Me.Label16.Text = "Total"
+        Me.Label16.Top = 0.2083!
+        Me.Label16.Width = 0.875!
+        '
+        'Label20
+        '
+        Me.Label20.Height = 0.1667!
+        Me.Label20.HyperLink = Nothing
+        Me.Label20.Left = 8.7083!
+        Me.Label20.Name = "Label20"
+        Me.Label20.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label20.Tag = "DetachedLabel"
+        Me.Label20.Text = "Current"
+        Me.Label20.Top = 0.0417!
+        Me.Label20.Width = 0.875!
+        '
+        'Label17
+        '
+        Me.Label17.Height = 0.1667!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 8.7083!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label17.Tag = "DetachedLabel"
+        Me.Label17.Text = "Month Total"
+        Me.Label17.Top = 0.2083!
+        Me.Label17.Width = 0.875!
+        '
+        'Label19
+        '
+        Me.Label19.Height = 0.1667!
+        Me.Label19.HyperLink = Nothing
+        Me.Label19.Left = 9.625!
+        Me.Label19.Name = "Label19"
+        Me.Label19.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label19.Tag = "DetachedLabel"
+        Me.Label19.Text = "YTD"
+        Me.Label19.Top = 0.0417!
+        Me.Label19.Width = 0.875!
+        '
+        'Label18
+        '
+        Me.Label18.Height = 0.1667!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 9.625!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " normal; text-align: right"
+        Me.Label18.Tag = "DetachedLabel"
+        Me.Label18.Text = "Total  "
+        Me.Label18.Top = 0.2083!
+        Me.Label18.Width = 0.875!
+        '
+        'Label28
+        '
+        Me.Label28.Height = 0.1667!
+        Me.Label28.HyperLink = Nothing
+        Me.Label28.Left = 1.9688!
+        Me.Label28.Name = "Label28"
+        Me.Label28.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label28.Tag = "Hide=1"
+        Me.Label28.Text = "Child"
+        Me.Label28.Top = 0.0417!
+        Me.Label28.Width = 0.375!
+        '
+        'Label29
+        '
+        Me.Label29.Height = 0.1667!
+        Me.Label29.HyperLink = Nothing
+        Me.Label29.Left = 1.9688!
+        Me.Label29.Name = "Label29"
+        Me.Label29.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label29.Tag = "Hide=1"
+        Me.Label29.Text = "ID"
+        Me.Label29.Top = 0.2083!
+        Me.Label29.Width = 0.375!
+        '
+        'Label30
+        '
+        Me.Label30.Height = 0.1667!
+        Me.Label30.HyperLink = Nothing
+        Me.Label30.Left = 2.5625!
+        Me.Label30.Name = "Label30"
+        Me.Label30.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label30.Tag = "Hide=1"
+        Me.Label30.Text = "Child"
+        Me.Label30.Top = 0.0417!
+        Me.Label30.Width = 0.5938!
+        '
+        'Label31
+        '
+        Me.Label31.Height = 0.1563!
+        Me.Label31.HyperLink = Nothing
+        Me.Label31.Left = 2.625!
+        Me.Label31.Name = "Label31"
+        Me.Label31.Style = "color: Navy; font-size: 8pt; font-weight: normal; text-align: center"
+        Me.Label31.Tag = "Hide=1"
+        Me.Label31.Text = "Name"
+        Me.Label31.Top = 0.2083!
+        Me.Label31.Width = 0.5!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0.0!
+        Me.Line1.Left = 0.0!
+        Me.Line1.LineColor = System.Drawing.Color.FromArgb(CType(CType(0,Byte),Integer), CType(CType(0,Byte),Integer), CType(CType(128,Byte),Integer))
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Tag = ""
+        Me.Line1.Top = 0.4167!
+        Me.Line1.Width = 10.5!
+        Me.Line1.X1 = 0.0!
+        Me.Line1.X2 = 10.5!
+        Me.Line1.Y1 = 0.4167!
+        Me.Line1.Y2 = 0.4167!
+        '
+        'LabelFooter
+        '
+        Me.LabelFooter.Height = 0.0!
+        Me.LabelFooter.Name = "LabelFooter"
+        Me.LabelFooter.Visible = false
+        '
+        'PayeeHeader
+        '
+        Me.PayeeHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label36, Me.txtTaxID, Me.lblTaxID, Me.txtProviderAPID, Me.lblProviderAPID, Me.TextBox11, Me.Label35, Me.TextBox5, Me.TextBox2, Me.TextBox3, Me.txtPayWho, Me.Label37, Me.txtProviderID, Me.txtFamilyID})
+        Me.PayeeHeader.DataField = "Payee"
+        Me.PayeeHeader.Height = 0.1667!
+        Me.PayeeHeader.Name = "PayeeHeader"
+        '
+        'Label36
+        '
+        Me.Label36.Height = 0.1667!
+        Me.Label36.HyperLink = Nothing
+        Me.Label36.Left = 0.0417!
+        Me.Label36.Name = "Label36"
+        Me.Label36.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.Label36.Tag = ""
+        Me.Label36.Text = "Payee:"
+        Me.Label36.Top = 0.0!
+        Me.Label36.Width = 0.5733!
+        '
+        'txtTaxID
+        '
+        Me.txtTaxID.CanGrow = false
+        Me.txtTaxID.DataField = "TaxID"
+        Me.txtTaxID.Height = 0.1666667!
+        Me.txtTaxID.Left = 5.3542!
+        Me.txtTaxID.Name = "txtTaxID"
+        Me.txtTaxID.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: justify"
+        Me.txtTaxID.Tag = ""
+        Me.txtTaxID.Text = "TaxID"
+        Me.txtTaxID.Top = 0.0!
+        Me.txtTaxID.Width = 1.0!
+        '
+        'lblTaxID
+        '
+        Me.lblTaxID.Height = 0.1667!
+        Me.lblTaxID.HyperLink = Nothing
+        Me.lblTaxID.Left = 4.8542!
+        Me.lblTaxID.Name = "lblTaxID"
+        Me.lblTaxID.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.lblTaxID.Tag = ""
+        Me.lblTaxID.Text = "Tax ID:"
+        Me.lblTaxID.Top = 0.0!
+        Me.lblTaxID.Width = 0.5!
+        '
+        'txtProviderAPID
+        '
+        Me.txtProviderAPID.CanGrow = false
+        Me.txtProviderAPID.DataField = "ProviderAPID"
+        Me.txtProviderAPID.Height = 0.1666667!
+        Me.txtProviderAPID.Left = 9.3542!
+        Me.txtProviderAPID.Name = "txtProviderAPID"
+        Me.txtProviderAPID.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: justify"
+        Me.txtProviderAPID.Tag = ""
+        Me.txtProviderAPID.Text = "ProviderAPID"
+        Me.txtProviderAPID.Top = 0.0!
+        Me.txtProviderAPID.Width = 1.125!
+        '
+        'lblProviderAPID
+        '
+        Me.lblProviderAPID.Height = 0.1667!
+        Me.lblProviderAPID.HyperLink = Nothing
+        Me.lblProviderAPID.Left = 8.8542!
+        Me.lblProviderAPID.Name = "lblProviderAPID"
+        Me.lblProviderAPID.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.lblProviderAPID.Tag = ""
+        Me.lblProviderAPID.Text = "APID:"
+        Me.lblProviderAPID.Top = 0.0!
+        Me.lblProviderAPID.Width = 0.5!
+        '
+        'TextBox11
+        '
+        Me.TextBox11.CanGrow = false
+        Me.TextBox11.DataField = "ChildCount"
+        Me.TextBox11.Height = 0.1666667!
+        Me.TextBox11.Left = 3.1667!
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: justify"
+        Me.TextBox11.Tag = ""
+        Me.TextBox11.Text = "ChildCount"
+        Me.TextBox11.Top = 0.0!
+        Me.TextBox11.Width = 0.4583!
+        '
+        'Label35
+        '
+        Me.Label35.Height = 0.1667!
+        Me.Label35.HyperLink = Nothing
+        Me.Label35.Left = 2.3333!
+        Me.Label35.Name = "Label35"
+        Me.Label35.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.Label35.Tag = ""
+        Me.Label35.Text = "Child Count:"
+        Me.Label35.Top = 0.0!
+        Me.Label35.Width = 0.7917!
+        '
+        'TextBox5
+        '
+        Me.TextBox5.DataField = "Payee"
+        Me.TextBox5.Height = 0.1667!
+        Me.TextBox5.Left = 0.4583!
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox5.Tag = ""
+        Me.TextBox5.Text = "Payee"
+        Me.TextBox5.Top = 0.0!
+        Me.TextBox5.Width = 1.8333!
+        '
+        'TextBox2
+        '
+        Me.TextBox2.CanGrow = false
+        Me.TextBox2.DataField = "ProviderType"
+        Me.TextBox2.Height = 0.1666667!
+        Me.TextBox2.Left = 7.2292!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox2.Tag = ""
+        Me.TextBox2.Text = "ProviderType"
+        Me.TextBox2.Top = 0.0!
+        Me.TextBox2.Width = 1.5938!
+        '
+        'TextBox3
+        '
+        Me.TextBox3.CanGrow = false
+        Me.TextBox3.DataField = "ProviderTypeLabel"
+        Me.TextBox3.Height = 0.1666667!
+        Me.TextBox3.Left = 6.354!
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left; text-decoration"& _
+            ": underline"
+        Me.TextBox3.Tag = ""
+        Me.TextBox3.Text = "ProviderTypeLabel"
+        Me.TextBox3.Top = 0.0!
+        Me.TextBox3.Width = 0.8438!
+        '
+        'txtPayWho
+        '
+        Me.txtPayWho.CanGrow = false
+        Me.txtPayWho.DataField = "PayWho"
+        Me.txtPayWho.Height = 0.1666667!
+        Me.txtPayWho.Left = 3.6563!
+        Me.txtPayWho.Name = "txtPayWho"
+        Me.txtPayWho.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left; text-decoration"& _
+            ": underline"
+        Me.txtPayWho.Tag = ""
+        Me.txtPayWho.Text = "PayWho"
+        Me.txtPayWho.Top = 0.0!
+        Me.txtPayWho.Width = 0.5!
+        '
+        'Label37
+        '
+        Me.Label37.Height = 0.1667!
+        Me.Label37.HyperLink = Nothing
+        Me.Label37.Left = 4.1875!
+        Me.Label37.Name = "Label37"
+        Me.Label37.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.Label37.Tag = ""
+        Me.Label37.Text = "ID:"
+        Me.Label37.Top = 0.0!
+        Me.Label37.Width = 0.2083!
+        '
+        'txtProviderID
+        '
+        Me.txtProviderID.CanGrow = false
+        Me.txtProviderID.DataField = "ProviderID"
+        Me.txtProviderID.Height = 0.1666667!
+        Me.txtProviderID.Left = 4.3958!
+        Me.txtProviderID.Name = "txtProviderID"
+        Me.txtProviderID.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: justify"
+        Me.txtProviderID.Tag = ""
+        Me.txtProviderID.Text = "ProviderID"
+        Me.txtProviderID.Top = 0.0!
+        Me.txtProviderID.Width = 0.4583!
+        '
+        'txtFamilyID
+        '
+        Me.txtFamilyID.CanGrow = false
+        Me.txtFamilyID.DataField = "FamilyID"
+        Me.txtFamilyID.Height = 0.1666667!
+        Me.txtFamilyID.Left = 4.396!
+        Me.txtFamilyID.Name = "txtFamilyID"
+        Me.txtFamilyID.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: justify"
+        Me.txtFamilyID.Tag = ""
+        Me.txtFamilyID.Text = "FamilyID"
+        Me.txtFamilyID.Top = 0.0!
+        Me.txtFamilyID.Visible = false
+        Me.txtFamilyID.Width = 0.4583!
+        '
+        'PayeeFooter
+        '
+        Me.PayeeFooter.CanGrow = false
+        Me.PayeeFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label32, Me.TextBox1, Me.TextBox7, Me.TextBox8, Me.TextBox12})
+        Me.PayeeFooter.KeepTogether = true
+        Me.PayeeFooter.Name = "PayeeFooter"
+        '
+        'Label32
+        '
+        Me.Label32.Height = 0.1667!
+        Me.Label32.HyperLink = Nothing
+        Me.Label32.Left = 3.9167!
+        Me.Label32.Name = "Label32"
+        Me.Label32.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label32.Tag = "DetachedLabel"
+        Me.Label32.Text = "Subtotal"
+        Me.Label32.Top = 0.0!
+        Me.Label32.Width = 1.0938!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "Payee"
+        Me.TextBox1.Height = 0.1667!
+        Me.TextBox1.Left = 0.0!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox1.Tag = ""
+        Me.TextBox1.Text = "Payee"
+        Me.TextBox1.Top = 0.0!
+        Me.TextBox1.Width = 3.875!
+        '
+        'TextBox7
+        '
+        Me.TextBox7.CanGrow = false
+        Me.TextBox7.DataField = "PriorTotal"
+        Me.TextBox7.Height = 0.1666667!
+        Me.TextBox7.Left = 7.7917!
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox7.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox7.SummaryGroup = "PayeeHeader"
+        Me.TextBox7.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox7.Tag = ""
+        Me.TextBox7.Text = "PriorTotal"
+        Me.TextBox7.Top = 0.0!
+        Me.TextBox7.Width = 0.875!
+        '
+        'TextBox8
+        '
+        Me.TextBox8.CanGrow = false
+        Me.TextBox8.DataField = "CurrentTotal"
+        Me.TextBox8.Height = 0.1666667!
+        Me.TextBox8.Left = 8.7083!
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox8.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox8.SummaryGroup = "PayeeHeader"
+        Me.TextBox8.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox8.Tag = ""
+        Me.TextBox8.Text = "CurrentTotal"
+        Me.TextBox8.Top = 0.0!
+        Me.TextBox8.Width = 0.875!
+        '
+        'TextBox12
+        '
+        Me.TextBox12.CanGrow = false
+        Me.TextBox12.DataField = "Total"
+        Me.TextBox12.Height = 0.1666667!
+        Me.TextBox12.Left = 9.625!
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox12.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox12.SummaryGroup = "PayeeHeader"
+        Me.TextBox12.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox12.Tag = ""
+        Me.TextBox12.Text = "Total"
+        Me.TextBox12.Top = 0.0!
+        Me.TextBox12.Width = 0.875!
+        '
+        'VoucherIDHeader
+        '
+        Me.VoucherIDHeader.DataField = "VoucherID"
+        Me.VoucherIDHeader.Height = 0.0!
+        Me.VoucherIDHeader.Name = "VoucherIDHeader"
+        Me.VoucherIDHeader.Visible = false
+        '
+        'VoucherIDFooter
+        '
+        Me.VoucherIDFooter.CanGrow = false
+        Me.VoucherIDFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.TextBox13, Me.Label38, Me.TextBox14, Me.TextBox15, Me.TextBox16})
+        Me.VoucherIDFooter.Height = 0.1667!
+        Me.VoucherIDFooter.KeepTogether = true
+        Me.VoucherIDFooter.Name = "VoucherIDFooter"
+        '
+        'TextBox13
+        '
+        Me.TextBox13.CanGrow = false
+        Me.TextBox13.DataField = "VoucherID"
+        Me.TextBox13.Height = 0.1666667!
+        Me.TextBox13.Left = 4.0!
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox13.Tag = ""
+        Me.TextBox13.Text = "VoucherID"
+        Me.TextBox13.Top = 0.0!
+        Me.TextBox13.Width = 0.5833!
+        '
+        'Label38
+        '
+        Me.Label38.Height = 0.1667!
+        Me.Label38.HyperLink = Nothing
+        Me.Label38.Left = 4.625!
+        Me.Label38.Name = "Label38"
+        Me.Label38.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight:"& _
+            " bold; text-align: left; text-decoration: underline"
+        Me.Label38.Tag = ""
+        Me.Label38.Text = "Subtotal"
+        Me.Label38.Top = 0.0!
+        Me.Label38.Width = 1.0833!
+        '
+        'TextBox14
+        '
+        Me.TextBox14.CanGrow = false
+        Me.TextBox14.DataField = "PriorTotal"
+        Me.TextBox14.Height = 0.1666667!
+        Me.TextBox14.Left = 7.791403!
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox14.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox14.SummaryGroup = "VoucherIDHeader"
+        Me.TextBox14.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox14.Tag = ""
+        Me.TextBox14.Text = "PriorTotal"
+        Me.TextBox14.Top = 0.0!
+        Me.TextBox14.Width = 0.875!
+        '
+        'TextBox15
+        '
+        Me.TextBox15.CanGrow = false
+        Me.TextBox15.DataField = "CurrentTotal"
+        Me.TextBox15.Height = 0.1666667!
+        Me.TextBox15.Left = 8.708!
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox15.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox15.SummaryGroup = "VoucherIDHeader"
+        Me.TextBox15.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox15.Tag = ""
+        Me.TextBox15.Text = "CurrentTotal"
+        Me.TextBox15.Top = 0.0!
+        Me.TextBox15.Width = 0.875!
+        '
+        'TextBox16
+        '
+        Me.TextBox16.CanGrow = false
+        Me.TextBox16.DataField = "Total"
+        Me.TextBox16.Height = 0.1666667!
+        Me.TextBox16.Left = 9.624701!
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox16.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox16.SummaryGroup = "VoucherIDHeader"
+        Me.TextBox16.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox16.Tag = ""
+        Me.TextBox16.Text = "Total"
+        Me.TextBox16.Top = 0.0!
+        Me.TextBox16.Width = 0.875!
+        '
+        'ProgramIDHeader
+        '
+        Me.ProgramIDHeader.DataField = "ProgramID"
+        Me.ProgramIDHeader.Height = 0.0!
+        Me.ProgramIDHeader.Name = "ProgramIDHeader"
+        Me.ProgramIDHeader.Visible = false
+        '
+        'ProgramIDFooter
+        '
+        Me.ProgramIDFooter.CanGrow = false
+        Me.ProgramIDFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.TextBox17, Me.TextBox18, Me.TextBox19, Me.TextBox20})
+        Me.ProgramIDFooter.Height = 0.1667!
+        Me.ProgramIDFooter.KeepTogether = true
+        Me.ProgramIDFooter.Name = "ProgramIDFooter"
+        '
+        'TextBox17
+        '
+        Me.TextBox17.CanGrow = false
+        Me.TextBox17.DataField = "PriorTotal"
+        Me.TextBox17.Height = 0.1666667!
+        Me.TextBox17.Left = 7.791404!
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox17.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox17.SummaryGroup = "ProgramIDHeader"
+        Me.TextBox17.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox17.Tag = ""
+        Me.TextBox17.Text = "PriorTotal"
+        Me.TextBox17.Top = 0.0!
+        Me.TextBox17.Width = 0.875!
+        '
+        'TextBox18
+        '
+        Me.TextBox18.CanGrow = false
+        Me.TextBox18.DataField = "CurrentTotal"
+        Me.TextBox18.Height = 0.1666667!
+        Me.TextBox18.Left = 8.708!
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox18.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox18.SummaryGroup = "ProgramIDHeader"
+        Me.TextBox18.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox18.Tag = ""
+        Me.TextBox18.Text = "CurrentTotal"
+        Me.TextBox18.Top = 0.0!
+        Me.TextBox18.Width = 0.875!
+        '
+        'TextBox19
+        '
+        Me.TextBox19.CanGrow = false
+        Me.TextBox19.DataField = "Total"
+        Me.TextBox19.Height = 0.1666667!
+        Me.TextBox19.Left = 9.624702!
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.TextBox19.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.TextBox19.SummaryGroup = "ProgramIDHeader"
+        Me.TextBox19.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox19.Tag = ""
+        Me.TextBox19.Text = "Total"
+        Me.TextBox19.Top = 0.0!
+        Me.TextBox19.Width = 0.875!
+        '
+        'TextBox20
+        '
+        Me.TextBox20.DataField = "=[ProgramName] + "" Subtotal"""
+        Me.TextBox20.Height = 0.1667!
+        Me.TextBox20.Left = 4.5!
+        Me.TextBox20.Name = "TextBox20"
+        Me.TextBox20.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox20.Tag = ""
+        Me.TextBox20.Text = "=[ProgramName] & "" Subtotal"""
+        Me.TextBox20.Top = 0.0!
+        Me.TextBox20.Width = 2.6667!
+        '
+        'ProgramNameHeader
+        '
+        Me.ProgramNameHeader.DataField = "ProgramName"
+        Me.ProgramNameHeader.Height = 0.0!
+        Me.ProgramNameHeader.Name = "ProgramNameHeader"
+        '
+        'ProgramNameFooter
+        '
+        Me.ProgramNameFooter.Height = 0.0!
+        Me.ProgramNameFooter.Name = "ProgramNameFooter"
+        '
+        'Label80
+        '
+        Me.Label80.Height = 0.15625!
+        Me.Label80.HyperLink = Nothing
+        Me.Label80.Left = 7.364996!
+        Me.Label80.Name = "Label80"
+        Me.Label80.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label80.Tag = "DetachedLabel"
+        Me.Label80.Text = "Report Total:"
+        Me.Label80.Top = 0.04191674!
+        Me.Label80.Width = 0.7854993!
+        '
+        'Text82
+        '
+        Me.Text82.DataField = "PriorTotal"
+        Me.Text82.Height = 0.1666667!
+        Me.Text82.Left = 8.149997!
+        Me.Text82.Name = "Text82"
+        Me.Text82.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Text82.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.Text82.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text82.Tag = ""
+        Me.Text82.Text = "PriorTotal"
+        Me.Text82.Top = 0.03191666!
+        Me.Text82.Width = 0.8079993!
+        '
+        'Text83
+        '
+        Me.Text83.DataField = "Total"
+        Me.Text83.Height = 0.1666667!
+        Me.Text83.Left = 9.707997!
+        Me.Text83.Name = "Text83"
+        Me.Text83.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Text83.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.Text83.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text83.Tag = ""
+        Me.Text83.Text = "Total"
+        Me.Text83.Top = 0.0515834!
+        Me.Text83.Width = 0.75!
+        '
+        'Text84
+        '
+        Me.Text84.DataField = "CurrentTotal"
+        Me.Text84.Height = 0.1666667!
+        Me.Text84.Left = 8.957997!
+        Me.Text84.Name = "Text84"
+        Me.Text84.OutputFormat = "$#,##0.00;($#,##0.00)"
+        Me.Text84.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: right"
+        Me.Text84.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text84.Tag = ""
+        Me.Text84.Text = "CurrentTotal"
+        Me.Text84.Top = 0.05191667!
+        Me.Text84.Width = 0.75!
+        '
+        'Text119
+        '
+        Me.Text119.DataField = "StartDate"
+        Me.Text119.Height = 0.1666667!
+        Me.Text119.Left = 6.150333!
+        Me.Text119.Name = "Text119"
+        Me.Text119.OutputFormat = "M/d/yy"
+        Me.Text119.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se"& _
+            "t: 1"
+        Me.Text119.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Min
+        Me.Text119.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text119.Tag = ""
+        Me.Text119.Text = "StartDate"
+        Me.Text119.Top = 0.03191666!
+        Me.Text119.Width = 0.5833333!
+        '
+        'Text120
+        '
+        Me.Text120.DataField = "StopDate"
+        Me.Text120.Height = 0.1666667!
+        Me.Text120.Left = 6.775333!
+        Me.Text120.Name = "Text120"
+        Me.Text120.OutputFormat = "M/d/yy"
+        Me.Text120.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center; ddo-char-se"& _
+            "t: 1"
+        Me.Text120.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Max
+        Me.Text120.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text120.Tag = ""
+        Me.Text120.Text = "StopDate"
+        Me.Text120.Top = 0.03191666!
+        Me.Text120.Width = 0.5833333!
+        '
+        'Label122
+        '
+        Me.Label122.Height = 0.15625!
+        Me.Label122.HyperLink = Nothing
+        Me.Label122.Left = 5.027!
+        Me.Label122.Name = "Label122"
+        Me.Label122.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label122.Tag = "DetachedLabel"
+        Me.Label122.Text = "Service Date Range:"
+        Me.Label122.Top = 0.03191666!
+        Me.Label122.Width = 1.12375!
+        '
+        'Label106
+        '
+        Me.Label106.Height = 0.1666667!
+        Me.Label106.HyperLink = Nothing
+        Me.Label106.Left = 0.029!
+        Me.Label106.Name = "Label106"
+        Me.Label106.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label106.Tag = "DetachedLabel"
+        Me.Label106.Text = "Total Children Serviced:"
+        Me.Label106.Top = 0.0!
+        Me.Label106.Width = 1.325!
+        '
+        'Text107
+        '
+        Me.Text107.DataField = "ChildTotal"
+        Me.Text107.Height = 0.1666667!
+        Me.Text107.Left = 1.354!
+        Me.Text107.Name = "Text107"
+        Me.Text107.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Text107.Tag = ""
+        Me.Text107.Text = "ChildTotal"
+        Me.Text107.Top = 0.0003333203!
+        Me.Text107.Width = 0.5!
+        '
+        'Label144
+        '
+        Me.Label144.Height = 0.1659722!
+        Me.Label144.HyperLink = Nothing
+        Me.Label144.Left = 6.712833!
+        Me.Label144.Name = "Label144"
+        Me.Label144.Style = "color: Navy; font-family: Times New Roman; font-size: 11pt; font-weight: normal; "& _
+            "text-align: left; ddo-char-set: 1"
+        Me.Label144.Tag = ""
+        Me.Label144.Text = "-"
+        Me.Label144.Top = 0.01108328!
+        Me.Label144.Width = 0.1041667!
+        '
+        'Label64
+        '
+        Me.Label64.Height = 0.1666667!
+        Me.Label64.HyperLink = Nothing
+        Me.Label64.Left = 3.641!
+        Me.Label64.Name = "Label64"
+        Me.Label64.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label64.Tag = "DetachedLabel"
+        Me.Label64.Text = "Total Providers:"
+        Me.Label64.Top = 0.0003333203!
+        Me.Label64.Width = 0.873!
+        '
+        'TextBox9
+        '
+        Me.TextBox9.DataField = "ProviderTotal"
+        Me.TextBox9.Height = 0.1666667!
+        Me.TextBox9.Left = 4.514!
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox9.Tag = ""
+        Me.TextBox9.Text = "ProviderTotal"
+        Me.TextBox9.Top = 0.01033331!
+        Me.TextBox9.Width = 0.434!
+        '
+        'Label69
+        '
+        Me.Label69.Height = 0.1666667!
+        Me.Label69.HyperLink = Nothing
+        Me.Label69.Left = 2.151!
+        Me.Label69.Name = "Label69"
+        Me.Label69.Style = "color: Navy; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.Label69.Tag = "DetachedLabel"
+        Me.Label69.Text = "Total Families:"
+        Me.Label69.Top = 0.01033331!
+        Me.Label69.Width = 0.873!
+        '
+        'TextBox25
+        '
+        Me.TextBox25.DataField = "FamilyTotal"
+        Me.TextBox25.Height = 0.1666667!
+        Me.TextBox25.Left = 3.024!
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Style = "color: Black; font-size: 8pt; font-weight: bold; text-align: left"
+        Me.TextBox25.Tag = ""
+        Me.TextBox25.Text = "FamilyTotal"
+        Me.TextBox25.Top = 0.01033331!
+        Me.TextBox25.Width = 0.3759999!
+        '
+        'OleDBDataSource1
+        '
+        OleDBDataSource1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\Users\ReportUser\Documents\CAREReports2000.mdb"
+        OleDBDataSource1.SQL = "Select * from [qrptVoucherHistory]"
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Bottom = 0.5!
+        Me.PageSettings.Margins.Left = 0.25!
+        Me.PageSettings.Margins.Right = 0.25!
+        Me.PageSettings.Margins.Top = 0.5!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
+        Me.PageSettings.PaperHeight = 11!
+        Me.PageSettings.PaperWidth = 8.5!
+        Me.PrintWidth = 10.5!
+        Me.Script = resources.GetString("$this.Script")
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.CriteriaHeader)
+        Me.Sections.Add(Me.LabelHeader)
+        Me.Sections.Add(Me.PayeeHeader)
+        Me.Sections.Add(Me.VoucherIDHeader)
+        Me.Sections.Add(Me.ProgramNameHeader)
+        Me.Sections.Add(Me.ProgramIDHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.ProgramIDFooter)
+        Me.Sections.Add(Me.ProgramNameFooter)
+        Me.Sections.Add(Me.VoucherIDFooter)
+        Me.Sections.Add(Me.PayeeFooter)
+        Me.Sections.Add(Me.LabelFooter)
+        Me.Sections.Add(Me.CriteriaFooter)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-si"& _
+                    "ze: 10pt; color: Black; ddo-char-set: 204", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Times New Roman; font-size: 14pt; font-weight: bold; font-style: italic", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 13pt; font-weight: bold", "Heading3", "Normal"))
+        CType(Me.ProgramID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.LedgerDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PaymentTypeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.RateTypeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CareTimeID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Rate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Units, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text58, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Current, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Prior, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text77, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text113, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text114, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BatchID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.VoucherID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ChildName, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text139, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label33, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblTitle, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtReportDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label86, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtVoucherDateStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label34, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label39, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtVoucherDateStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProgramID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label40, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label41, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtVoucherNoStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label43, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label44, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtVoucherNoStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtChildID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label47, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtBatchNoStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label49, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label50, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtBatchNoStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label54, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label42, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtServStartDate, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label67, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label68, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtServDateStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label48, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPayeeStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label71, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label72, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPayeeStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label45, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFiscalYearStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label46, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label51, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFiscalYearStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCheckNoStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label52, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label53, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCheckNoStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtSpecialistID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label55, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtControlNoStart, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label56, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label57, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtControlNoStop, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label58, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label59, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label60, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label61, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label62, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label63, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label29, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label31, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label36, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtTaxID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblTaxID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderAPID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblProviderAPID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label35, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPayWho, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label37, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtProviderID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtFamilyID, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label32, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label38, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label80, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text82, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text83, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text84, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text119, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text120, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label122, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label106, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Text107, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label144, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label64, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label69, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+End Sub
+End Class
