@@ -1,0 +1,6 @@
+#!/usr/bin/env bash
+# Builds the solution and runs the tests (README: "Test").
+set -euo pipefail
+cd "$(dirname "$0")/.."
+export MONO_IOMAP=all
+dotnet test tests/CARE.Tests/CARE.Tests.vbproj
