@@ -3,4 +3,5 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
+bash tools/db.sh
 dotnet test tests/CARE.Tests/CARE.Tests.vbproj

@@ -20,7 +20,7 @@ Public Class AgencyImageValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As AgencyImage) As Boolean Implements ICustomEntityValidator(Of AgencyImage).Validate
         entityRecord = recordToValidate
-        For Each validation In Validations
+        For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then
                 IsValid = False
             End If

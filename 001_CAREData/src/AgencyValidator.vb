@@ -66,7 +66,7 @@ Public Class AgencyValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Agency) As Boolean Implements ICustomEntityValidator(Of Agency).Validate
         entityRecord = recordToValidate
-        For Each validation In Validations
+        For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then
                 IsValid = False
             End If
@@ -104,7 +104,7 @@ Public Class AgencyDeletionValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Agency) As Boolean Implements ICustomEntityValidator(Of Agency).Validate
         Me.recordToValidate = recordToValidate
-        For Each validation In Validations
+        For Each validation As ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then
                 Message = validation.Message
                 IsValid = False

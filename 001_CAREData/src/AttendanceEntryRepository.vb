@@ -86,7 +86,7 @@ Public Class AttendanceEntryRepository
         End If
     End Function
 
-    Function [New](childID As Integer?, providerID As Integer?) As AttendanceEntry
+    Overloads Function [New](childID As Integer?, providerID As Integer?) As AttendanceEntry
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
 
             Dim AttendanceEntry As New AttendanceEntry

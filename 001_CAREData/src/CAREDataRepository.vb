@@ -1717,13 +1717,13 @@ Partial Public Class CAREDataRepository
     ''' The Optional Integer parameters default to 0 here. inactiveToInclude only takes effect in
     ''' the Active branch.
     ''' </summary>
-    Public Function Specialists(ByVal active As Integer, Optional inactiveToInclude As Integer = Nothing, Optional restrictByUserID As Integer = Nothing) As List(Of Specialist)
+    Public Function Specialists(ByVal RecordStatus As Integer, Optional inactiveToInclude As Integer = Nothing, Optional restrictByUserID As Integer = Nothing) As List(Of Specialist)
         'inactiveToInclude - ID of inactive specialist to be included in query.
         'restrictByUserID - if set, only specialists attached to indicated user will be returned.
 
         Dim q As List(Of Specialist)
 
-        Select Case active
+        Select Case RecordStatus
             Case InactiveStatus.Inactive
                 q = (From e In Entities.Specialists
                      Where e.Active = False

@@ -6,6 +6,7 @@ Imports log4net
 Partial Public Class CAREEntities
 
     Public Interceptor As DebugDbInterceptor = New DebugDbInterceptor
+    Public BaseModel As EDM_BaseModel
 
 #Region "---------------Constructors--------------"
     ''' <summary>
@@ -21,7 +22,7 @@ Partial Public Class CAREEntities
 #End Region
 
 #Region "---------------Methods--------------"
-    Partial Private Sub OnContextCreated()
+    Private Sub OnContextCreated()
         CommonConstructor()
     End Sub
 
@@ -29,6 +30,19 @@ Partial Public Class CAREEntities
     End Sub
 #End Region
 
+End Class
+
+''' <summary>
+''' The model handed to the Debug constructor; it carries no members yet.
+''' </summary>
+Public Class EDM_BaseModel
+End Class
+
+''' <summary>
+''' Command interceptor for Debug builds; it keeps EF's default (pass-through) handling.
+''' </summary>
+Public Class DebugDbInterceptor
+    Inherits Infrastructure.Interception.DbCommandInterceptor
 End Class
 
 #End If

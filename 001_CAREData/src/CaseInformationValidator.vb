@@ -104,9 +104,7 @@ Public Class CaseInformationValidator
 			Me.ValidationField = ValidationField
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 			Dim family As Family = CType(dataObject, Family)
 			IsValid = CheckComplianceTaskRequirement(family)
 			Return IsValid
@@ -154,9 +152,7 @@ Public Class CaseInformationValidator
 			Me.familyRepository = familyRepository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim validateCertDateLessThanChildTermDate As Boolean = AllowCertDateLessThanChildTerm(localFamily)
 			dataObject = localFamily
@@ -189,9 +185,7 @@ Public Class CaseInformationValidator
 			Me.Repository = Repository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim termDateLockValid As Boolean = CheckDateLockedByFamily8501Lock(localFamily)
@@ -235,9 +229,7 @@ Public Class CaseInformationValidator
 			Me.familyRepository = familyRepository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim termDateCascadeValid As Boolean = CheckTermDateCascade(localFamily)
@@ -272,9 +264,7 @@ Public Class CaseInformationValidator
 			Me.familyRepository = familyRepository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim validateCaseNumberDuplication As Boolean = CheckCaseNum(localFamily)
@@ -310,9 +300,7 @@ Public Class CaseInformationValidator
 			Me.childRepository = childRepository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim validateCaseNumberDuplication As Boolean = CheckCaseNum(localFamily)
@@ -347,9 +335,7 @@ Public Class CaseInformationValidator
 			Me.familyRepository = familyRepository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim validateFirstServedDate As Boolean = FirstServedBeforeChildEnrolledDate(localFamily)
@@ -373,9 +359,7 @@ Public Class CaseInformationValidator
 			Me.repository = repository
 		End Sub
 
-		Public Overrides Function Validate(<Runtime.InteropServices.Optional>
-										   <Runtime.InteropServices.DefaultParameterValue(Nothing)>
-										   ByRef dataObject As Object) As Boolean
+		Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
 			Dim localFamily As Family = CType(dataObject, Family)
 			Dim specialistValid As Boolean = CheckSpecialist(localFamily)
@@ -385,7 +369,7 @@ Public Class CaseInformationValidator
 		End Function
 
 		Public Function CheckSpecialist(ByRef family As Family) As Boolean
-			Dim numFamilySpecialists As List(Of Specialist)
+			Dim numFamilySpecialists As List(Of FamilySpecialist)
 			Dim validate As Boolean
 			Dim ID As Integer = family.ID
 

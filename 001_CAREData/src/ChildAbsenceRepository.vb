@@ -213,7 +213,7 @@ Public Class ChildAbsenceRepository
     ''' <summary>
     ''' Only ChildID is preset. Nothing is saved here.
     ''' </summary>
-    Public Function [New](ByVal ChildID As Integer) As ChildAbsence
+    Public Overloads Function [New](ByVal ChildID As Integer) As ChildAbsence
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
 
             Return New ChildAbsence With {.ChildID = ChildID}

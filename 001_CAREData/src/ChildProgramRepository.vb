@@ -133,7 +133,7 @@ Public Class ChildProgramRepository
                                             Where e.ID = TemplateID
                                             Select e).FirstOrDefault
 
-        Dim NewNOA = FamilyNOARepository.New()
+        Dim NewNOA = FamilyNOARepository.[New]()
         Dim DefaultMethodOption = FamilyNOARepository.GetDefaultMethodOption()
         ' Any nonzero print address option turns PrintAddress on.
         Dim isPrintAddressOptionChecked = FamilyNOARepository.GetPrintAddressOption() <> 0

@@ -37,7 +37,7 @@ Public Class ChildProgramScheduleRepository
     Public Overrides Function Find(id As Integer) As ChildProgramSchedule
         If SecurityValidations.HasViewRights(Me.CannotViewMessage) Then
 
-            Find = Entities.ChildProgramSchedules(id).FirstOrDefault()
+            Find = Entities.ChildProgramSchedules(id, Nothing).FirstOrDefault()
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -45,7 +45,7 @@ Public Class ChildProgramScheduleRepository
 
     Public Overrides Function List(Optional childID As Integer = 0) As List(Of ChildProgramSchedule)
         If SecurityValidations.HasViewRights(Me.CannotViewMessage) Then
-            List = Entities.ChildProgramSchedules(childID).ToList
+            List = Entities.ChildProgramSchedules(childID, Nothing).ToList
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If

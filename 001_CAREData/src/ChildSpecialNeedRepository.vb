@@ -151,7 +151,7 @@ Public Class ChildSpecialNeedRepository
         End If
     End Function
 
-    Public Function [New](ChildID As Integer) As ChildSpecialNeed
+    Public Overloads Function [New](ChildID As Integer) As ChildSpecialNeed
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             ' The ChildID is filled in so the later division check in Create can resolve the
             ' child's family.

@@ -19,7 +19,7 @@ Public Class ChildStatusEntryRepository
     Public ChildStatusEntryValidator As ChildStatusEntryValidator
 
     Private Sub SetFamilyDivisionID(childID As Integer)
-        Dim child As Child = (From c In ConfirmSecureChildList Where c.ID = childID).FirstOrDefault
+        Dim child As Child = (From c In Entities.Children.Include("Family") Where c.ID = childID).FirstOrDefault
         If child IsNot Nothing Then
             familyDivisionID = child.Family.DivisionID
             UserFamilyID = child.FamilyID
@@ -41,7 +41,7 @@ Public Class ChildStatusEntryRepository
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             Find = (From e In Entities.ChildStatusEntries.Include("ChildStatus") Where e.ID = id Select e).FirstOrDefault
         Else
-            Throw New ModelValidation.ModelValidationException(CareData.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
 
     End Function
@@ -52,7 +52,7 @@ Public Class ChildStatusEntryRepository
                     Where e.ChildID = childID
                     Select e).ToList
         Else
-            Throw New ModelValidation.ModelValidationException(CareData.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
 

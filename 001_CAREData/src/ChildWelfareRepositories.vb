@@ -72,7 +72,7 @@ Public Class CW115ReportHeaderRepository
 
     End Function
 
-    Public Function [New](divisionID As Integer) As CW115ReportHeader
+    Public Overloads Function [New](divisionID As Integer) As CW115ReportHeader
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
             Dim newHeader As CW115ReportHeader = New CW115ReportHeader()
             newHeader.DivisionID = divisionID
@@ -329,7 +329,7 @@ Public Class ScheduleComplianceRepository
             Throw New ModelValidationException("You do not have permission to edit data for this provider.")
         End If
 
-        For Each entity In Entities.ScheduleComplianceTasks.Where(Function(e) e.ScheduleComplianceID = ScheduleComplianceID)
+        For Each entity As ScheduleComplianceTask In Entities.ScheduleComplianceTasks.Where(Function(e) e.ScheduleComplianceID = ScheduleComplianceID)
 
             Entities.DeleteObject(entity)
 

@@ -18,4 +18,17 @@ Partial Public Class DBContextCAREData
 
 #End Region
 
+    ''' <summary>
+    ''' The CAREEntities entry of the config, the same connection the ObjectContext uses.
+    ''' </summary>
+    Private Shared Function GetConnectionString() As String
+        Return "name=CAREEntities"
+    End Function
+
+    ''' <summary>
+    ''' No context events are handled yet.
+    ''' </summary>
+    Private Sub ManageEvents()
+    End Sub
+
 End Class

@@ -16,7 +16,7 @@ Public Class DatabaseUtilities
 
     Private Property _EntityConString As String
 
-    Private Property _SQLCon As SqlConnection
+    Private Property _SQLCon As Npgsql.NpgsqlConnection
 
     ''' <summary>
     ''' Command timeout in seconds. It is the default for the overloads that take a nullable
@@ -41,7 +41,7 @@ Public Class DatabaseUtilities
             End If
         End Using
 
-        _SQLCon = New SqlConnection(EntitySQLConn)
+        _SQLCon = New Npgsql.NpgsqlConnection(EntitySQLConn)
     End Sub
 
     Public Sub New(ByRef EntityCon As Data.Entity.Core.EntityClient.EntityConnection)
@@ -60,11 +60,11 @@ Public Class DatabaseUtilities
 
         connSettings = ConfigurationManager.ConnectionStrings(connectionString)
         If Not connSettings Is Nothing Then
-            _SQLCon = New SqlConnection(connSettings.ConnectionString)
+            _SQLCon = New Npgsql.NpgsqlConnection(connSettings.ConnectionString)
         Else
             ' A connection name missing from the config falls back to the Entity store connection
             ' string.
-            _SQLCon = New SqlConnection(_EntityConString)
+            _SQLCon = New Npgsql.NpgsqlConnection(_EntityConString)
 
         End If
     End Sub
@@ -87,7 +87,7 @@ Public Class DatabaseUtilities
                 ' Retries once with the Entity store string. Without one, the open error is
                 ' swallowed and the command that follows fails on the closed connection.
                 If _EntityConString <> "" Then
-                    _SQLCon = New SqlConnection(_EntityConString)
+                    _SQLCon = New Npgsql.NpgsqlConnection(_EntityConString)
                     _SQLCon.Open()
                 End If
             End Try
@@ -108,7 +108,7 @@ Public Class DatabaseUtilities
     ''' </summary>
     Public Function ExecuteProcedure(procName As String, retVal As Boolean, ParamArray procParams() As SqlParameter) As Integer
 
-        Dim Query As New SqlCommand()
+        Dim Query As New Npgsql.NpgsqlCommand()
         Dim RetValue As Integer
 
         Log = LogManager.GetLogger(MethodBase.GetCurrentMethod().DeclaringType)
@@ -148,7 +148,7 @@ Public Class DatabaseUtilities
     ''' Works like the overload above, but errors are returned as -1 without being logged.
     ''' </summary>
     Public Function ExecuteProcedure(procName As String, userID As Integer, retVal As Boolean, ParamArray procParams() As SqlParameter) As Integer
-        Dim Query As New SqlCommand()
+        Dim Query As New Npgsql.NpgsqlCommand()
         Dim RetValue As Integer
 
         Try
@@ -156,7 +156,7 @@ Public Class DatabaseUtilities
 
             ' Set User ID 
             Using uQuery = PrepareCommand("spSetUserContextInfo", False, New SqlParameter("@criUserID", userID))
-                Call uQuery.ExecuteReader()
+                Call uQuery.ExecuteNonQuery()
                 Call uQuery.Parameters.Clear()
             End Using
 
@@ -226,7 +226,7 @@ Public Class DatabaseUtilities
             Call OpenConnection()
 
             Using uQuery = PrepareCommand("spSetUserContextInfo", False, New SqlParameter("@criUserID", UserId))
-                Call uQuery.ExecuteReader()
+                Call uQuery.ExecuteNonQuery()
                 Call uQuery.Parameters.Clear()
             End Using
 
@@ -297,8 +297,8 @@ Public Class DatabaseUtilities
     ''' The caller owns the returned reader and must close it. Without CloseConnection, closing the
     ''' reader leaves the connection open. Returns Nothing on any error.
     ''' </summary>
-    Public Function ExecuteProcedureReturnReader(procName As String, ParamArray procParams() As SqlParameter) As SqlDataReader
-        Dim MyDataReader As SqlDataReader = Nothing
+    Public Function ExecuteProcedureReturnReader(procName As String, ParamArray procParams() As SqlParameter) As Npgsql.NpgsqlDataReader
+        Dim MyDataReader As Npgsql.NpgsqlDataReader = Nothing
 
         Try
             Call OpenConnection()
@@ -316,8 +316,8 @@ Public Class DatabaseUtilities
     ''' <summary>
     ''' Here closing the reader also closes the connection.
     ''' </summary>
-    Public Function ExecuteProcedureReturnReader(procName As String, timeout As Integer?, ParamArray procParams() As SqlParameter) As SqlDataReader
-        Dim MyDataReader As SqlDataReader = Nothing
+    Public Function ExecuteProcedureReturnReader(procName As String, timeout As Integer?, ParamArray procParams() As SqlParameter) As Npgsql.NpgsqlDataReader
+        Dim MyDataReader As Npgsql.NpgsqlDataReader = Nothing
 
         Try
             Call OpenConnection()
@@ -372,7 +372,7 @@ Public Class DatabaseUtilities
             Call OpenConnection()
 
             Using uQuery = PrepareCommand("spSetUserContextInfo", False, New SqlParameter("@criUserID", UserId))
-                Call uQuery.ExecuteReader()
+                Call uQuery.ExecuteNonQuery()
                 Call uQuery.Parameters.Clear()
             End Using
 
@@ -444,30 +444,37 @@ Public Class DatabaseUtilities
     End Function
 
     ''' <summary>
-    ''' The caller's parameters are added to the new command as they are, so every caller must clear
-    ''' the collection before those parameters can be used again.
+    ''' The caller's parameters are copied into the new command, so they can be used again.
     ''' </summary>
-    Private Function PrepareCommand(procName As String, retVal As Boolean, ParamArray procParameters() As SqlParameter) As SqlCommand
-        Dim Query As New SqlCommand()
+    Private Function PrepareCommand(procName As String, retVal As Boolean, ParamArray procParameters() As SqlParameter) As Npgsql.NpgsqlCommand
+        Dim Query As New Npgsql.NpgsqlCommand()
         Dim pm As SqlParameter
         Dim QueryStr As String
+        Dim Arguments As New List(Of String)
 
         Query.Connection = _SQLCon
-        Query.CommandType = Data.CommandType.StoredProcedure
-        Query.CommandText = procName
+
+        ' The procedure is a PostgreSQL function, called with each parameter by its name without
+        ' the "@". A parameter with no value is left out, so the function's default applies.
+        ' Output parameters are read back from the result columns of the same names.
+        For Each pm In procParameters
+            If pm.Value Is Nothing AndAlso pm.Direction = ParameterDirection.Input Then Continue For
+            Dim storeParm = Query.Parameters.AddWithValue(pm.ParameterName.TrimStart("@"c), If(pm.Value, DBNull.Value))
+            storeParm.Direction = pm.Direction
+            If pm.Direction <> ParameterDirection.Output Then Arguments.Add("""" & storeParm.ParameterName & """ => @" & storeParm.ParameterName)
+        Next
+        Query.CommandText = "SELECT * FROM """ & procName & """(" & String.Join(", ", Arguments) & ")"
 
         If retVal Then
             ' make room for the retVal if it's going to be returned
-            Dim retParm As SqlParameter
-            ' ExecuteProcedure reads the result back by this exact name.
-            retParm = New SqlParameter("RetVal", Data.SqlDbType.Int)
+            Dim retParm As Npgsql.NpgsqlParameter
+            ' ExecuteProcedure reads the result back by this exact name. The function's integer
+            ' result is the column RetVal, which Npgsql reads back into an Output parameter.
+            Query.CommandText &= " AS ""RetVal"""
+            retParm = New Npgsql.NpgsqlParameter("RetVal", Data.DbType.Int32)
             Query.Parameters.Add(retParm)
-            retParm.Direction = Data.ParameterDirection.ReturnValue
+            retParm.Direction = Data.ParameterDirection.Output
         End If
-
-        For Each pm In procParameters
-            pm = Query.Parameters.Add(pm)
-        Next
 
         QueryStr = "EXEC " & procName & " "
         For Each pm In procParameters
@@ -503,8 +510,8 @@ Public Class DatabaseUtilities
 
             OpenConnection()
 
-            Dim bulkCopy As New SqlBulkCopy(_SQLCon)
-            bulkCopy.DestinationTableName = tableName
+            Dim sourceColumns As New List(Of String)
+            Dim tableColumns As New List(Of String)
 
             ' The restriction matches the bare table name in any schema.
             Dim tableSchema As DataTable = _SQLCon.GetSchema("Columns", {Nothing, Nothing, tableName, Nothing})
@@ -513,17 +520,24 @@ Public Class DatabaseUtilities
                 For Each row In tableSchema.Rows
 
                     ' Columns are matched by name, ignoring case. Source columns with no match are
-                    ' left out. If nothing matches, no mapping is added and SqlBulkCopy copies by
+                    ' left out. If nothing matches, no mapping is added and the columns are copied by
                     ' position.
                     If String.Equals(col.ColumnName, row("COLUMN_NAME"), StringComparison.OrdinalIgnoreCase) Then
-                        bulkCopy.ColumnMappings.Add(col.ColumnName, row("COLUMN_NAME"))
+                        sourceColumns.Add(col.ColumnName)
+                        tableColumns.Add("""" & row("COLUMN_NAME") & """")
                     End If
 
                 Next
 
             Next
 
-            bulkCopy.WriteToServer(dt)
+            ' The rows go in through COPY as CSV, where an empty field is a null and every value is quoted.
+            If sourceColumns.Count = 0 Then sourceColumns = (From c As DataColumn In dt.Columns Select c.ColumnName).ToList()
+            Using writer = _SQLCon.BeginTextImport("COPY """ & tableName & """" & If(tableColumns.Count > 0, " (" & String.Join(", ", tableColumns) & ")", "") & " FROM STDIN (FORMAT csv)")
+                For Each dataRow As DataRow In dt.Rows
+                    writer.WriteLine(String.Join(",", sourceColumns.Select(Function(c) If(IsDBNull(dataRow(c)), "", """" & dataRow(c).ToString().Replace("""", """""") & """"))))
+                Next
+            End Using
             importSuccessful = True
 
         Catch

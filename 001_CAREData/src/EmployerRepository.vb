@@ -32,10 +32,10 @@ Public Class EmployerRepository
     ''' <param name="id">Primary Key ID of the entry to return.</param>
     Public Overrides Function Find(ByVal id As Integer) As Employer
         Dim entity As Employer
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             entity = Entities.Employers.Include("IndustryType").Where(Function(i) i.ID = id).FirstOrDefault
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return entity
     End Function
@@ -46,10 +46,10 @@ Public Class EmployerRepository
     ''' <param name="id">Not used in this context.</param>
     Public Overrides Function List(Optional ByVal id As Integer = 0) As System.Collections.Generic.List(Of Employer)
         Dim items As List(Of Employer)
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             items = Entities.Employers.Include("IndustryType").ToList
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return items
     End Function

@@ -1,6 +1,7 @@
 Imports OfficeOpenXml
 
 Public Module ExcelPackageExtensions
+    <System.Runtime.CompilerServices.Extension()>
     Public Function ToDataTable(ByVal package As ExcelPackage) As DataTable
         Dim worksheet As ExcelWorksheet = package.Workbook.Worksheets.First()
         Dim table As New DataTable()

@@ -101,7 +101,7 @@ Public Class FamilyCaseNoteRepository
     ''' function's integer result unchanged.
     ''' </summary>
     Public Function CopyToProviderLogNotes(ID As Integer, ProviderID As Integer, LogDate As DateTime, LogNotes As String) As Integer
-        Return Entities.FamilyNotes_CopyToProviderLog(ID, ProviderID, LogDate, LogNotes, UserID())
+        Return Entities.FamilyNotes_CopyToProviderLog(ID, ProviderID, LogDate, LogNotes, UserID)
     End Function
 
     Public Sub SendMessage(familyNoteID As Integer)

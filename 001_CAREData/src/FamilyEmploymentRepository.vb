@@ -69,7 +69,7 @@ Public Class FamilyEmploymentRepository
 
 
     Public Overrides Function Find(id As Integer) As FamilyEmployment
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             Return (From e In Entities.FamilyEmployments.Include("Family")
                     Where e.ID = id
                     Select e).FirstOrDefault
@@ -86,7 +86,7 @@ Public Class FamilyEmploymentRepository
     ''' </summary>
     Public Function FindFamily(id As Integer) As Family
         Dim Family As Family
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             If id = 0 Then
                 Family = New Family()
             Else
@@ -129,7 +129,7 @@ Public Class FamilyEmploymentRepository
     ''' </summary>
     Public Overrides Function List(Optional id As Integer = 0) As System.Collections.Generic.List(Of FamilyEmployment)
         Dim familyEmploymentList As List(Of FamilyEmployment)
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             familyEmploymentList = (From e In Entities.FamilyEmployments.Include("Family").Include("FamilyEmploymentSchedules").Include("FamilyEmploymentSchedules.FamilyEmploymentScheduleDetails").Include("IndustryType")
                               Where e.Family.ID = id
                               Select e).OrderByDescending(Function(e) e.StartDate).ToList
@@ -271,7 +271,7 @@ Public Class FamilyEmploymentRepository
         Dim newDateValidator As New FamilyEmploymentScheduleValidator(Me, EmploymentSchedule.EffectiveDate)
         Validators.Add(newDateValidator)
 
-        If CheckUserDataRestrictionRights(UserID, "Edit", 0, familyEmployment.FamilyID) Then
+        If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, familyEmployment.FamilyID) Then
             If newDateValidator.Validate(familyEmployment) Then
                 Entities.SaveChanges()
                 Return FamilyEmploymentSchedule(EmploymentSchedule.ID)
@@ -584,10 +584,10 @@ Public Class FamilyEmploymentRepository
             ' both sides, so every division and restriction check runs even when the object
             ' right is already False.
             If Me.familyDivisionID <> 0 Then
-                objRight.Value.CanView = objRight.Value.CanView And CheckDivisionRights(UserID, familyDivisionID, "View") And CheckUserDataRestrictionRights(UserID, "View", 0, UserFamilyID)
-                objRight.Value.CanAdd = objRight.Value.CanAdd And CheckDivisionRights(UserID, familyDivisionID, "Add") And CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID)
-                objRight.Value.CanEdit = objRight.Value.CanEdit And CheckDivisionRights(UserID, familyDivisionID, "Edit") And CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID)
-                objRight.Value.CanDelete = objRight.Value.CanDelete And CheckDivisionRights(UserID, familyDivisionID, "Delete") And CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID)
+                objRight.Value.CanView = objRight.Value.CanView And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "View") And SecurityValidations.CheckUserDataRestrictionRights(UserID, "View", 0, UserFamilyID)
+                objRight.Value.CanAdd = objRight.Value.CanAdd And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Add") And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID)
+                objRight.Value.CanEdit = objRight.Value.CanEdit And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Edit") And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID)
+                objRight.Value.CanDelete = objRight.Value.CanDelete And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Delete") And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID)
             End If
         Next
 
@@ -609,10 +609,10 @@ Public Class FamilyEmploymentRepository
         UserFamilyID = If(schedule IsNot Nothing, schedule.FamilyEmployment.FamilyID, 0)
 
         If UserFamilyID <> 0 Then
-            Dim canView = CheckUserDataRestrictionRights(UserID, "View", 0, UserFamilyID)
-            Dim canAdd = CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID)
-            Dim canEdit = CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID)
-            Dim canDelete = CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID)
+            Dim canView = SecurityValidations.CheckUserDataRestrictionRights(UserID, "View", 0, UserFamilyID)
+            Dim canAdd = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID)
+            Dim canEdit = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID)
+            Dim canDelete = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID)
 
             result.CanView = result.CanView And canView
             result.CanAdd = result.CanAdd And canAdd

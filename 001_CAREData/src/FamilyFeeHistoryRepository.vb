@@ -150,7 +150,7 @@ Public Class FamilyFeeHistoryRepository
 
     End Function
 
-  Public Function [New](familyID As Integer) As FamilyFeeHistoryItem
+  Public Overloads Function [New](familyID As Integer) As FamilyFeeHistoryItem
 
     If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
 
@@ -335,9 +335,9 @@ Public Class FamilyFeeHistoryRepository
 
   End Function
 
-  Function getRemittance_CFCS(format As Integer) As String
+  Function getRemittance_QUAVIMEX(format As Integer) As String
 
-    Return Entities.GetFamilyFeeStatement_CFCS(format).FirstOrDefault
+    Return Entities.GetFamilyFeeStatement_QUAVIMEX(format).FirstOrDefault
 
   End Function
 
@@ -352,8 +352,8 @@ Public Class FamilyFeeHistoryRepository
 
   End Function
 
-  Function SaveReport_CFCS(format As Integer, comments As String) As Integer
-    Return Entities.FamilyFeeStatement_CFCS(format, comments)
+  Function SaveReport_QUAVIMEX(format As Integer, comments As String) As Integer
+    Return Entities.FamilyFeeStatement_QUAVIMEX(format, comments)
 
   End Function
 

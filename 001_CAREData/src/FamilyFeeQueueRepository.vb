@@ -325,7 +325,7 @@ Public Class FamilyFeeQueueRepository
 
         ' Posting is governed by add rights on FamilyFeeHistoryForm, not by this form's rights,
         ' and divisions are checked for "Add".
-        Dim familyFeeHistoryRights As FormRights = SecurityRepository.FindObjectRights("FamilyFeeHistoryForm")
+        Dim familyFeeHistoryRights As SecurityRight = SecurityRepository.FindObjectRights("FamilyFeeHistoryForm")
         If familyFeeHistoryRights.CanAdd Then
             ' Uses the same criteria as the ledger insert below, so the division check covers the
             ' rows being posted.

@@ -37,10 +37,10 @@ Public Class FamilyFeeScheduleRepository
     ''' <param name="id">Primary Key ID of the entry to return.</param>
     Public Overrides Function Find(ByVal id As Integer) As FamilyFeeSchedule
         Dim entity As FamilyFeeSchedule
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             entity = Entities.FamilyFeeSchedules.Include("FamilyFeeDescription").Where(Function(i) i.ID = id).FirstOrDefault
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return entity
     End Function
@@ -50,7 +50,7 @@ Public Class FamilyFeeScheduleRepository
                                                    Optional ByVal Size As Integer = Nothing) As List(Of FamilyFeeSchedule)
 
         Dim items As List(Of FamilyFeeSchedule)
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             items = Entities.FamilyFeeSchedules.Include("FamilyFeeDescription") _
                     .Where(Function(e) e.EffectiveDate = EffectiveDate And e.FamilyFeeDescriptionID = id _
                                        And (e.FamilySize = Size Or Size = 0)) _
@@ -60,7 +60,7 @@ Public Class FamilyFeeScheduleRepository
                     .ThenBy(Function(i) i.FamilyIncome) _
                     .ToList
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return items
 
@@ -72,7 +72,7 @@ Public Class FamilyFeeScheduleRepository
     ''' <param name="id">Not used in this context.</param>
     Public Overrides Function List(Optional ByVal id As Integer = 0) As System.Collections.Generic.List(Of FamilyFeeSchedule)
         Dim items As List(Of FamilyFeeSchedule)
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             items = Entities.FamilyFeeSchedules.Include("FamilyFeeDescription") _
                     .OrderBy(Function(n) n.FamilyFeeDescription.Name) _
                     .ThenByDescending(Function(d) d.EffectiveDate) _
@@ -80,7 +80,7 @@ Public Class FamilyFeeScheduleRepository
                     .ThenBy(Function(i) i.FamilyIncome) _
                     .ToList
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return items
     End Function

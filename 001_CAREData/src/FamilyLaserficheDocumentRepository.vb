@@ -287,7 +287,7 @@ Public Class FamilyLaserficheDocumentRepository
     ''' This only pre-fills FamilyID. The division and restriction checks for that family happen
     ''' in Create.
     ''' </summary>
-    Public Function [New](FamilyID As Integer) As FamilyDocument
+    Public Overloads Function [New](FamilyID As Integer) As FamilyDocument
 
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Return New FamilyDocument With {.FamilyID = FamilyID}

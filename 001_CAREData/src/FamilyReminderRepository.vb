@@ -328,7 +328,7 @@ Public Class FamilyReminderRepository
     End Function
 
     Function CurrentAndOverdueReminders() As List(Of FamilyReminder)
-        Return (From r In Entities.FamilyReminders Join su In Entities.SpecialistUsers On r.SpecialistID Equals su.SpecialistID Where su.UserID = UserID And r.CompletionDate Is Nothing And (r.DueDate < System.Data.Entity.DbFunctions.AddDays(Today, su.ExpirationNotice))) _
+        Return (From r In Entities.FamilyReminders Join su In Entities.SpecialistUsers On r.SpecialistID Equals su.SpecialistID Where su.UserID = UserID And r.CompletionDate Is Nothing And (r.DueDate < System.Data.Entity.DbFunctions.AddDays(Today, su.ExpirationNotice)) Select r) _
             .Include("Family").Include("Specialist").Include("FamilyComplianceTasks.ComplianceTask") _
             .OrderBy(Function(e) e.DueDate) _
             .ThenBy(Function(l) l.Family.PrimaryLastName) _

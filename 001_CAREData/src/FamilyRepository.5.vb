@@ -41,7 +41,7 @@ Partial Public Class FamilyRepository
         Return Entities.FamilyFees_FeeList(FamilyID).ToList
     End Function
     Public Function GetFamilyFees_Fee(IncomeFeeId As Integer, FamilyID As Integer) As FamilyFee_FeeItem
-        Return Entities.FamilyFees_FeeList(FamilyID).Where(Function(x) x.ID = IncomeFeeId).FirstOrDefault
+        Return Entities.FamilyFees_FeeList(FamilyID).Where(Function(x) x.IncomeFeeID = IncomeFeeId).FirstOrDefault
     End Function
 #End Region
 

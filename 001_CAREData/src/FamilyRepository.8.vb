@@ -143,7 +143,7 @@ Public Class CalWorksValidator
 
         ' Every validation runs even after one fails, so all failing rules are checked in one
         ' pass.
-        For Each validation In Validations
+        For Each validation As ValidationBase In Validations
             If validation.Validate(Family) = False Then
                 ' IsValid is set to True only in the constructor, so one failed Validate call
                 ' leaves it False for later calls on the same instance.

@@ -125,7 +125,7 @@ Public Class FamilySchoolRepository
         'Determine the rights for the objects passed.
         Dim Rights = SecurityRepository.FindAllObjectRights(list)
 
-        For Each right In Rights
+        For Each right As KeyValuePair(Of String, SecurityRight) In Rights
             ' familyDivisionID is set only when the constructor found the family. Without it, the
             ' object rights come back with no division or family narrowing.
             If familyDivisionID <> 0 Then

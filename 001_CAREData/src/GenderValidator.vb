@@ -25,7 +25,7 @@ Public Class GenderValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Gender) As Boolean Implements ICustomEntityValidator(Of Gender).Validate
         entityRecord = recordToValidate
-        For Each validation In Validations
+        For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then
                 IsValid = False
             End If

@@ -13,7 +13,7 @@ Imports System.Runtime.Serialization
 Imports System.Xml.Serialization
 
 
-<Assembly: System.Data.Entity.Core.Metadata.Edm.EdmSchemaAttribute()>
+<Assembly: System.Data.Entity.Core.Objects.DataClasses.EdmSchemaAttribute()>
 
 
 

@@ -94,7 +94,7 @@ Public Class LockRepository
                       Join u In Entities.Users On e.UserID Equals u.ID
                       Where e.Item = Item
                       Select Name = u.FirstName & " " & u.LastName).FirstOrDefault
-        Return If(Result Is Nothing, "", Result.Name)
+        Return If(Result Is Nothing, "", Result)
     End Function
     Public Function LockingUserID(Item As String) As Integer
         ' This gives 0 when the item has no lock or the lock has no matching user.
@@ -102,6 +102,6 @@ Public Class LockRepository
                       Join u In Entities.Users On e.UserID Equals u.ID
                       Where e.Item = Item
                       Select ID = u.ID).FirstOrDefault
-        Return If(Result Is Nothing, 0, Result.ID)
+        Return Result
     End Function
 End Class

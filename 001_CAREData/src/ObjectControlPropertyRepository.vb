@@ -107,7 +107,7 @@ Public Class ObjectControlPropertyRepository
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
-    Public Function [New](ObjectControlID As Integer) As ObjectControlProperty
+    Public Overloads Function [New](ObjectControlID As Integer) As ObjectControlProperty
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then 'also used for edit
             Dim record As New ObjectControlProperty
             ' The ID is set even when no control has it. In that case the ObjectControl lookup

@@ -8,7 +8,7 @@ Public Class ProviderDirectDepositNotificationRepository
 
     Public ProviderDirectDepositNotificationValidations As ProviderDirectDepositNotificationValidator
 
-    Public Sub New(ByRef EntityData As Model.CAREEntities, Username As String, Optional providerID As Integer = 0)
+    Public Sub New(ByRef EntityData As CAREEntities, Username As String, Optional providerID As Integer = 0)
         MyBase.New(EntityData, Username)
         Me.ObjectName = "ProviderDirectDepositNotificationForm"
         Me.CannotAddMessage = "You do not have permission to add a new alert record."
@@ -22,7 +22,7 @@ Public Class ProviderDirectDepositNotificationRepository
         Initialize()
     End Sub
 
-    Public Overrides Function Find(id As Integer) As Model.ProviderDirectDepositNotification
+    Public Overrides Function Find(id As Integer) As ProviderDirectDepositNotification
         If SecurityValidations.HasViewRights(Me.CannotViewMessage, 0) Then
             Return ((From e In Entities.ProviderDirectDepositNotifications
                     Where e.ID = id
@@ -32,19 +32,19 @@ Public Class ProviderDirectDepositNotificationRepository
         End If
     End Function
 
-    Public Overrides Function List(Optional id As Integer = 0) As List(Of Model.ProviderDirectDepositNotification)
+    Public Overrides Function List(Optional id As Integer = 0) As List(Of ProviderDirectDepositNotification)
 
         Return (From e In Entities.ProviderDirectDepositNotifications
                 Where e.ProviderID = id
                 Select e).ToList
     End Function
 
-    Public Function ListSummary(Optional id As Integer = 0) As List(Of Model.ProviderDirectDepositNotificationItem)
+    Public Function ListSummary(Optional id As Integer = 0) As List(Of ProviderDirectDepositNotificationItem)
 
         Return Entities.ProviderDirectDepositNotification(id).ToList
     End Function
 
-    Public Function ListBydateRange(id As Integer?, startDate As Date?, stopDate As Date?, ShowInactive As Integer?) As List(Of Model.ProviderDirectDepositNotification)
+    Public Function ListBydateRange(id As Integer?, startDate As Date?, stopDate As Date?, ShowInactive As Integer?) As List(Of ProviderDirectDepositNotification)
         Dim blnShowInactive As Boolean? = (ShowInactive = 1)
 
 

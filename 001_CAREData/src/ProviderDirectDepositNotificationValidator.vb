@@ -2,10 +2,10 @@ Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
 Public Class ProviderDirectDepositNotificationValidator
     Inherits ValidatorBase
-    Implements ICustomEntityValidator(Of Model.ProviderDirectDepositNotification)
+    Implements ICustomEntityValidator(Of ProviderDirectDepositNotification)
 
     Private repository As ProviderDirectDepositNotificationRepository
-    Private ProviderDirectDepositNotification As Model.ProviderDirectDepositNotification
+    Private ProviderDirectDepositNotification As ProviderDirectDepositNotification
 
     Public Sub New(ByRef repository As ProviderDirectDepositNotificationRepository)
         Me.IsValid = True
@@ -17,7 +17,7 @@ Public Class ProviderDirectDepositNotificationValidator
         Me.Validations.Add(New ValidateDateRange("StartDate", "StopDate", "Stop date must be on or after start date."))
     End Sub
 
-    Public Function Validate(ByRef needstatusToValidate As Model.ProviderDirectDepositNotification) As Boolean Implements ICustomEntityValidator(Of Model.ProviderDirectDepositNotification).Validate
+    Public Function Validate(ByRef needstatusToValidate As ProviderDirectDepositNotification) As Boolean Implements ICustomEntityValidator(Of ProviderDirectDepositNotification).Validate
         Me.ProviderDirectDepositNotification = needstatusToValidate
 
         For Each v In Me.Validations

@@ -425,7 +425,7 @@ Public Class ProviderPaymentEntryRepository
                         If currentSchedule IsNot Nothing Then
                             If currentSchedule.ProviderPaymentNotes <> Nothing Then
                                 currentSchedule.ProviderPaymentNotes = currentSchedule.ProviderPaymentNotes.Replace(vbCr, "").Replace(vbLf, "")
-                                currentSchedule.ProviderPaymentNotes = currentSchedule.ProviderPaymentNotes.DefaultIfEmpty(Nothing)
+                                currentSchedule.ProviderPaymentNotes = DefaultIfEmpty(currentSchedule.ProviderPaymentNotes, Nothing)
                                 If currentSchedule.ProviderPaymentNotes <> Nothing Then
                                     If notes = "" Then
                                         notes = "Schedule " & currentSchedule.ID.ToString & ":" & currentSchedule.ProviderPaymentNotes & "."
@@ -702,10 +702,10 @@ Public Class ProviderPaymentEntryRepository
                         Dim sqlparams(8) As SqlParameter
                         sqlparams(0) = New SqlParameter("@criChildID", childID)
                         sqlparams(1) = New SqlParameter("@criProviderID", providerID)
-                        sqlparams(2) = New SqlParameter("@criProviderAPID", providerAPID.DefaultIfEmpty(DBNull.Value))
+                        sqlparams(2) = New SqlParameter("@criProviderAPID", DefaultIfEmpty(providerAPID, DBNull.Value))
                         sqlparams(3) = New SqlParameter("@criStartDate", startDate)
                         sqlparams(4) = New SqlParameter("@criStopDate", stopDate)
-                        sqlparams(5) = New SqlParameter("@criControlNumber", controlNumber.DefaultIfEmpty(DBNull.Value))
+                        sqlparams(5) = New SqlParameter("@criControlNumber", DefaultIfEmpty(controlNumber, DBNull.Value))
                         sqlparams(6) = New SqlParameter("@criUserID", Me.UserID)
                         sqlparams(7) = New SqlParameter("@criDivisionID", DivisionID)
                         sqlparams(8) = New SqlParameter("@criProgramID", ProgramID)
@@ -744,15 +744,15 @@ Public Class ProviderPaymentEntryRepository
                                      validationType As String) As Boolean
 
         Dim sqlparams As New List(Of SqlParameter)
-        sqlparams.Add(New SqlParameter("@criChildID", childID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criProviderID", providerID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criProviderAPID", providerAPID.DefaultIfEmpty("")))
-        sqlparams.Add(New SqlParameter("@criProgramID", ProgramID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criDivisionID", DivisionID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criStartDate", startDate.DefaultIfEmpty(DBNull.Value)))
-        sqlparams.Add(New SqlParameter("@criStopDate", stopDate.DefaultIfEmpty(DBNull.Value)))
-        sqlparams.Add(New SqlParameter("@criControlNumber", controlNumber.DefaultIfEmpty("")))
-        sqlparams.Add(New SqlParameter("@criScheduleOrPayment", validationType.DefaultIfEmpty("Schedule")))
+        sqlparams.Add(New SqlParameter("@criChildID", DefaultIfEmpty(childID, 0)))
+        sqlparams.Add(New SqlParameter("@criProviderID", DefaultIfEmpty(providerID, 0)))
+        sqlparams.Add(New SqlParameter("@criProviderAPID", DefaultIfEmpty(providerAPID, "")))
+        sqlparams.Add(New SqlParameter("@criProgramID", DefaultIfEmpty(ProgramID, 0)))
+        sqlparams.Add(New SqlParameter("@criDivisionID", DefaultIfEmpty(DivisionID, 0)))
+        sqlparams.Add(New SqlParameter("@criStartDate", DefaultIfEmpty(startDate, DBNull.Value)))
+        sqlparams.Add(New SqlParameter("@criStopDate", DefaultIfEmpty(stopDate, DBNull.Value)))
+        sqlparams.Add(New SqlParameter("@criControlNumber", DefaultIfEmpty(controlNumber, "")))
+        sqlparams.Add(New SqlParameter("@criScheduleOrPayment", DefaultIfEmpty(validationType, "Schedule")))
         sqlparams.Add(New SqlParameter("@criUserID", Me.UserID))
 
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
@@ -784,10 +784,10 @@ Public Class ProviderPaymentEntryRepository
                                                           stopDate As Date) As Boolean
 
         Dim sqlparams As New List(Of SqlParameter)
-        sqlparams.Add(New SqlParameter("@criChildID", childID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criProviderID", providerID.DefaultIfEmpty(0)))
-        sqlparams.Add(New SqlParameter("@criStartDate", startDate.DefaultIfEmpty(DBNull.Value)))
-        sqlparams.Add(New SqlParameter("@criStopDate", stopDate.DefaultIfEmpty(DBNull.Value)))
+        sqlparams.Add(New SqlParameter("@criChildID", DefaultIfEmpty(childID, 0)))
+        sqlparams.Add(New SqlParameter("@criProviderID", DefaultIfEmpty(providerID, 0)))
+        sqlparams.Add(New SqlParameter("@criStartDate", DefaultIfEmpty(startDate, DBNull.Value)))
+        sqlparams.Add(New SqlParameter("@criStopDate", DefaultIfEmpty(stopDate, DBNull.Value)))
         sqlparams.Add(New SqlParameter("@criUserID", Me.UserID))
 
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
@@ -853,7 +853,7 @@ Public Class ProviderPaymentEntryRepository
                             stopDateMsg = stopDateMsg & item.DateField & ": " & item.StopDate & "<br>"
                         Case "Other"
                             If item.DateField = "LOA dates" Then
-                                miscMsg = miscMsg & item.DateField & ": " & item.StartDate.DefaultIfEmpty("NULL") & " - " & item.StopDate.DefaultIfEmpty("NULL")
+                                miscMsg = miscMsg & item.DateField & ": " & DefaultIfEmpty(item.StartDate, "NULL") & " - " & DefaultIfEmpty(item.StopDate, "NULL")
                             ElseIf item.DateField = "Provider hold payments" Then
                                 miscMsg &= item.DateField
                             ElseIf item.DateField = "Program not assigned" Then
@@ -888,42 +888,42 @@ Public Class ProviderPaymentEntryRepository
 
     Public Function DuplicatePaymentOpt() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("TimeSheetEntryDuplicateValidation").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("TimeSheetEntryDuplicateValidation"), 0)
     End Function
 
     Public Function DisableScheduleProviderAlertsOpt() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("DisableProviderScheduleAlertinPPEntry").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("DisableProviderScheduleAlertinPPEntry"), 0)
     End Function
 
     Public Function DisplayTimeSheetErrorSysOpt() As Boolean
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("DisplayTimeSheetError").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("DisplayTimeSheetError"), 0)
     End Function
 
     Public Function NullScheduleStartDateSysOpt() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return CBool(dbUtilities.GetSystemOption("TimesheetEntryNullScheduleStartDate").DefaultIfEmpty(0)) 'Cast Integer to Boolean
+        Return CBool(DefaultIfEmpty(dbUtilities.GetSystemOption("TimesheetEntryNullScheduleStartDate"), 0)) 'Cast Integer to Boolean
     End Function
 
     Public Function GetAutoPopulateCntrlNumSysOpt() As Boolean
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("AutofillTimeSheetControlNumber").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("AutofillTimeSheetControlNumber"), 0)
     End Function
 
     Public Function ProgramSourceOption() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("ProgramSource").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("ProgramSource"), 0)
     End Function
 
     Public Function EnableAttendancecalculationOpt() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("EnableAttendanceBasedCalculation").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("EnableAttendanceBasedCalculation"), 0)
     End Function
 
     Public Function UnitProrationOpt() As Integer
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.GetSystemOption("TimeSheetScheduleProrationMethod").DefaultIfEmpty(0)
+        Return DefaultIfEmpty(dbUtilities.GetSystemOption("TimeSheetScheduleProrationMethod"), 0)
     End Function
 
     Public Function AttendanceListing(childID As Integer?,
@@ -1146,16 +1146,16 @@ Public Class ProviderPaymentEntryRepository
                 sqlparams(0) = New SqlParameter("@criOption", 1)
                 sqlparams(1) = New SqlParameter("@criDebug", 0)
                 sqlparams(2) = New SqlParameter("@criFamilyID", 0)
-                sqlparams(3) = New SqlParameter("@criChildID", ChildID.DefaultIfEmpty(0))
-                sqlparams(4) = New SqlParameter("@criProgramID", ProgramID.DefaultIfEmpty(0))
+                sqlparams(3) = New SqlParameter("@criChildID", DefaultIfEmpty(ChildID, 0))
+                sqlparams(4) = New SqlParameter("@criProgramID", DefaultIfEmpty(ProgramID, 0))
                 sqlparams(5) = New SqlParameter("@criScheduleID", 0)
-                sqlparams(6) = New SqlParameter("@criProviderID", ProviderID.DefaultIfEmpty(0))
-                sqlparams(7) = New SqlParameter("@criProviderAPID", ProviderAPID.DefaultIfEmpty(DBNull.Value))
+                sqlparams(6) = New SqlParameter("@criProviderID", DefaultIfEmpty(ProviderID, 0))
+                sqlparams(7) = New SqlParameter("@criProviderAPID", DefaultIfEmpty(ProviderAPID, DBNull.Value))
                 sqlparams(8) = New SqlParameter("@criStartDate", Startdate)
                 sqlparams(9) = New SqlParameter("@criStopDate", Stopdate)
                 sqlparams(10) = New SqlParameter("@criUserID", Me.UserID)
                 sqlparams(11) = New SqlParameter("@criDivisionID", DivisionID)
-                sqlparams(12) = New SqlParameter("@criSpecialistID", SpecialistID.DefaultIfEmpty(0))
+                sqlparams(12) = New SqlParameter("@criSpecialistID", DefaultIfEmpty(SpecialistID, 0))
                 sqlparams(13) = New SqlParameter("@criUseAttendance", UseAttendance)
                 sqlparams(14) = New SqlParameter("@criIncludeAttendance", IncludeAttendance)
 
@@ -1182,7 +1182,7 @@ Public Class ProviderPaymentEntryRepository
                                           IncludeAttendance As Integer) As List(Of ProviderPaymentEntry_Item)
 
         If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "View", ModelValidation.SecurityValidator.RestrictionType.Provider, ProviderID.Value) = True Then
-            Return Me.Entities.ProviderPaymentEntry_lstDetail_Multiple(DivisionID, ChildID, ProviderID, ProviderAPID.DefaultIfEmpty(Nothing), ProgramID, Startdate, Stopdate, Me.UserID, SpecialistID, IncludeAttendance).ToList()
+            Return Me.Entities.ProviderPaymentEntry_lstDetail_Multiple(DivisionID, ChildID, ProviderID, DefaultIfEmpty(ProviderAPID, Nothing), ProgramID, Startdate, Stopdate, Me.UserID, SpecialistID, IncludeAttendance).ToList()
         Else
             Return New List(Of ProviderPaymentEntry_Item)
         End If
@@ -1198,7 +1198,7 @@ Public Class ProviderPaymentEntryRepository
                                       SpecialistID As Integer?,
                                       IncludeAttendance As Integer) As Integer
 
-        Return Me.Entities.ProviderPaymentEntry_ValidatePayFamily(DivisionID, Startdate, Stopdate, ChildID, ProviderID, ProgramID).FirstOrDefault().DefaultIfEmpty(0)
+        Return DefaultIfEmpty(Me.Entities.ProviderPaymentEntry_ValidatePayFamily(DivisionID, Startdate, Stopdate, ChildID, ProviderID, ProgramID).FirstOrDefault(), 0)
 
     End Function
 

@@ -8,7 +8,7 @@ Public Class ProviderPaymentRMRAlertRepository
 
     Public ProviderPaymentRMRAlertValidations As ProviderPaymentRMRAlertValidator
 
-    Public Sub New(ByRef EntityData As Model.CAREEntities, Username As String, Optional providerID As Integer = 0)
+    Public Sub New(ByRef EntityData As CAREEntities, Username As String, Optional providerID As Integer = 0)
         MyBase.New(EntityData, Username)
         Me.ObjectName = "ProviderPaymentRMRAlerts"
         Me.CannotAddMessage = "You do not have permission to add a new alert record."
@@ -22,7 +22,7 @@ Public Class ProviderPaymentRMRAlertRepository
         Initialize()
     End Sub
 
-    Public Overrides Function Find(id As Integer) As Model.ProviderPaymentRMRAlert
+    Public Overrides Function Find(id As Integer) As ProviderPaymentRMRAlert
         If SecurityValidations.HasViewRights(Me.CannotViewMessage, 0) Then
             Return ((From e In Entities.ProviderPaymentRMRAlerts
                     Where e.ID = id
@@ -32,14 +32,14 @@ Public Class ProviderPaymentRMRAlertRepository
         End If
     End Function
 
-    Public Overrides Function List(Optional id As Integer = 0) As List(Of Model.ProviderPaymentRMRAlert)
+    Public Overrides Function List(Optional id As Integer = 0) As List(Of ProviderPaymentRMRAlert)
 
         Return (From e In Entities.ProviderPaymentRMRAlerts
                 Where e.ProviderID = id
                 Select e).ToList
     End Function
 
-    Public Function ListByChildProvider(childID As Integer?, providerID As Integer?, startDate As Date?, stopDate As Date?) As List(Of Model.ProviderPaymentRMRAlert)
+    Public Function ListByChildProvider(childID As Integer?, providerID As Integer?, startDate As Date?, stopDate As Date?) As List(Of ProviderPaymentRMRAlert)
         Dim x = startDate?.ToString.Replace("12:00:00 AM", "")
         Dim y = stopDate?.ToString.Replace("12:00:00 AM", "")
         Return (From e In Entities.ProviderPaymentRMRAlerts
@@ -47,7 +47,7 @@ Public Class ProviderPaymentRMRAlertRepository
                 Order By e.EntryDate Descending
                 Select e).ToList
     End Function
-    Public Function ListBydateRange(childID As Integer?, providerID As Integer?, startDate As Date?, stopDate As Date?) As List(Of Model.ProviderPaymentRMRAlert)
+    Public Function ListBydateRange(childID As Integer?, providerID As Integer?, startDate As Date?, stopDate As Date?) As List(Of ProviderPaymentRMRAlert)
 
         Dim lst = (From e In Entities.ProviderPaymentRMRAlerts
                    Where e.ProviderID = providerID And e.ChildID = childID

@@ -2,10 +2,10 @@ Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
 Public Class ProviderPaymentRMRAlertValidator
     Inherits ValidatorBase
-    Implements ICustomEntityValidator(Of Model.ProviderPaymentRMRAlert)
+    Implements ICustomEntityValidator(Of ProviderPaymentRMRAlert)
 
     Private repository As ProviderPaymentRMRAlertRepository
-    Private ProviderPaymentRMRAlert As Model.ProviderPaymentRMRAlert
+    Private ProviderPaymentRMRAlert As ProviderPaymentRMRAlert
 
     Public Sub New(ByRef repository As ProviderPaymentRMRAlertRepository)
         Me.IsValid = True
@@ -14,7 +14,7 @@ Public Class ProviderPaymentRMRAlertValidator
 
     End Sub
 
-    Public Function Validate(ByRef needstatusToValidate As Model.ProviderPaymentRMRAlert) As Boolean Implements ICustomEntityValidator(Of Model.ProviderPaymentRMRAlert).Validate
+    Public Function Validate(ByRef needstatusToValidate As ProviderPaymentRMRAlert) As Boolean Implements ICustomEntityValidator(Of ProviderPaymentRMRAlert).Validate
         Me.ProviderPaymentRMRAlert = needstatusToValidate
 
         For Each v In Me.Validations

@@ -43,8 +43,8 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
         ' The first failing check decides which exception message the caller sees.
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
             If SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Add") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", Enums.DataRestriction.Family, UserFamilyID) Then
-                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", Enums.DataRestriction.Provider, UserProviderID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", DataRestriction.Family, UserFamilyID) Then
+                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", DataRestriction.Provider, UserProviderID) Then
                         Entities.AddToProviderPaymentWaivedDelinquentFees(providerPaymentWaivedDelinquentFee)
                         SaveChanges()
                         Return providerPaymentWaivedDelinquentFee
@@ -69,8 +69,8 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
 
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
             If SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Delete") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", Enums.DataRestriction.Family, UserFamilyID) Then
-                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", Enums.DataRestriction.Provider, UserProviderID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", DataRestriction.Family, UserFamilyID) Then
+                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", DataRestriction.Provider, UserProviderID) Then
                         Dim providerPaymentWaivedDelinquentFeeToBeDeleted As ProviderPaymentWaivedDelinquentFee
 
                         ' The record is reloaded through Find, so deleting also needs view rights;
@@ -118,7 +118,7 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
     ''' Builds an unsaved record with its child, provider and dates filled in; it is never added to
     ''' the context here.
     ''' </summary>
-    Public Function [New](ByVal childID As Integer?, ByVal providerID As Integer?,
+    Public Overloads Function [New](ByVal childID As Integer?, ByVal providerID As Integer?,
                           ByVal startDate As Date?, ByVal stopDate As Date?) As ProviderPaymentWaivedDelinquentFee
 
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
@@ -158,8 +158,8 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
 
         ' The checks run in this order: family, provider, edit rights, then division. The first
         ' one that fails picks the message.
-        If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", Enums.DataRestriction.Family, UserFamilyID) Then
-            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", Enums.DataRestriction.Provider, UserProviderID) Then
+        If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Family, UserFamilyID) Then
+            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Provider, UserProviderID) Then
                 If SecurityValidations.HasEditRights(CannotEditMessage) Then
                     If SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Edit") Then
                         ' SaveChanges writes every pending change tracked by the shared context,
@@ -204,7 +204,7 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
     ''' All four values must match. With no ordering, the first matching row is returned, or Nothing
     ''' if none match.
     ''' </summary>
-    Public Function Find(ByVal childID As Integer?, ByVal providerID As Integer?,
+    Public Overloads Function Find(ByVal childID As Integer?, ByVal providerID As Integer?,
                          ByVal startDate As Date?, ByVal stopDate As Date?) As ProviderPaymentWaivedDelinquentFee
 
         If SecurityValidations.HasViewRights(CannotViewMessage) Then
@@ -304,8 +304,8 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
         Try
             Dim child = CAREDataRepository.ChildRepository().Find(ChildID)
             ' When the child is not found, the family check runs against family ID 0.
-            Dim canAccessFamilyData = SecurityValidations.CheckUserDataRestrictionRights(UserID, Action, Enums.DataRestriction.Family, If(child IsNot Nothing, child.FamilyID, 0))
-            Dim canAccessProviderData = SecurityValidations.CheckUserDataRestrictionRights(UserID, Action, Enums.DataRestriction.Provider, ProviderID)
+            Dim canAccessFamilyData = SecurityValidations.CheckUserDataRestrictionRights(UserID, Action, DataRestriction.Family, If(child IsNot Nothing, child.FamilyID, 0))
+            Dim canAccessProviderData = SecurityValidations.CheckUserDataRestrictionRights(UserID, Action, DataRestriction.Provider, ProviderID)
             ' And does not short-circuit, so both checks have already run before they are combined
             ' here.
             Return If(canAccessFamilyData And canAccessProviderData, 1, 0)

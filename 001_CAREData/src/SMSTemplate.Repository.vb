@@ -102,7 +102,7 @@ Public Class SMSTemplateRepository : Inherits EntityListRepository(Of SMSTemplat
             FamilyRepository = CAREDataRepository.FamilyRepository
           End If
           Dim ReferredFamily As Family = FamilyRepository.Find(ObjectID.Value)
-          Dim ReferredFamilyLanguage As NativeLanguage = Entities.NativeLanguages.Where(Function(e) e.ID = ReferredFamily.DocumentLanguageID).FirstOrDefault
+          Dim ReferredFamilyLanguage As NativeLanguage = Entities.NativeLanguages.Where(Function(e) CBool(e.ID = ReferredFamily.DocumentLanguageID)).FirstOrDefault
           Dim IsSpanish As Boolean = False
           If ReferredFamilyLanguage IsNot Nothing Then
             ' Only language code "01" counts as Spanish. A family with no matching language
@@ -126,7 +126,7 @@ Public Class SMSTemplateRepository : Inherits EntityListRepository(Of SMSTemplat
               ProviderRepository = CAREDataRepository.ProviderRepository
             End If
             Dim ReferredProvider As Provider = ProviderRepository.Find(ObjectID.Value)
-            Dim ReferredProviderLanguage As NativeLanguage = Entities.NativeLanguages.Where(Function(e) e.ID = ReferredProvider.NativeLanguageID).FirstOrDefault
+            Dim ReferredProviderLanguage As NativeLanguage = Entities.NativeLanguages.Where(Function(e) CBool(e.ID = ReferredProvider.NativeLanguageID)).FirstOrDefault
             Dim IsSpanish As Boolean = False
             If ReferredProviderLanguage IsNot Nothing Then
               ' Same rule as for families: code "01" means Spanish, and a missing language

@@ -219,7 +219,7 @@ Public Class ScheduleDetailTempRepository
         End If
     End Sub
 
-    Public Function List(ScheduleID As Integer, PaymentTypeCode As String) As List(Of ScheduleDetailTemp)
+    Public Overloads Function List(ScheduleID As Integer, PaymentTypeCode As String) As List(Of ScheduleDetailTemp)
         If SecurityValidations.HasViewRights(cannotViewMessage, 0) Then
             Compile_List()
             Return listCompiled(Entities, ScheduleID, PaymentTypeCode).ToList
@@ -459,7 +459,7 @@ Public Class ScheduleDetailTempRepository
 
     Public Sub UpdateDayIDs(ByVal record As ScheduleDetailTemp)
         Dim days As List(Of ScheduleDetailDayTemp) = (From e In Entities.ScheduleDetailDaysTemp Where e.ScheduleDetailID = record.ID Select e).ToList
-        For Each day In days
+        For Each day As ScheduleDetailDayTemp In days
             day.SourceScheduleDetailDayID = day.ID
         Next
     End Sub

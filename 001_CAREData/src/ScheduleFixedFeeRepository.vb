@@ -55,7 +55,7 @@ Public Class ScheduleFixedFeeRepository
                     Where e.ID = id _
                     Select e).FirstOrDefault()
         Else
-            Throw New ModelValidationException(ErrorSummary:=SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -70,7 +70,7 @@ Public Class ScheduleFixedFeeRepository
                     Where e.ScheduleID = parentId _
                     Select e).ToList()
         Else
-            Throw New ModelValidationException(ErrorSummary:=SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -117,7 +117,7 @@ Public Class ScheduleFixedFeeRepository
             End If
 
         Else
-            Throw New ModelValidationException(ErrorSummary:=SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
 

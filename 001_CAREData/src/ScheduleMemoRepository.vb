@@ -32,10 +32,10 @@ Public Class ScheduleMemoRepository
     ''' <param name="id">Primary Key ID of the entry to return.</param>
     Public Overrides Function Find(ByVal id As Integer) As ScheduleMemo
         Dim entity As ScheduleMemo
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             entity = Entities.ScheduleMemos.Where(Function(i) i.ID = id).FirstOrDefault
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return entity
     End Function
@@ -46,10 +46,10 @@ Public Class ScheduleMemoRepository
     ''' <param name="id">Not used in this context.</param>
     Public Overrides Function List(Optional ByVal id As Integer = 0) As System.Collections.Generic.List(Of ScheduleMemo)
         Dim items As List(Of ScheduleMemo)
-        If HasViewRights(CannotViewMessage) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
             items = Entities.ScheduleMemos.ToList
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
         Return items
     End Function

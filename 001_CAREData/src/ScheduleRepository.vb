@@ -527,6 +527,22 @@ Public Class ScheduleRepository
 
         Return Not op Is Nothing
     End Function
+    ''' <summary>
+    ''' True when the schedule's child has attendance at the schedule's provider within the
+    ''' schedule's dates (an open end is not limited) and, when the schedule names a classroom, in
+    ''' that classroom.
+    ''' </summary>
+    Public Function HasAttendanceSheetHistory(ByVal ScheduleID As Integer, ByVal ProviderID As Integer, ByVal ClassroomID As Integer?, ByVal StartDate As Date?, ByVal StopDate As Date?) As Boolean
+        Dim op = (From e In Entities.AttendanceHistoryItems
+                  Join s In Entities.Schedules On e.ChildID Equals s.ChildID
+                  Where s.ID = ScheduleID And e.ProviderID = ProviderID And
+                        (ClassroomID Is Nothing Or e.ClassroomID = ClassroomID) And
+                        (StartDate Is Nothing Or e.AttendanceDate >= StartDate) And
+                        (StopDate Is Nothing Or e.AttendanceDate <= StopDate)
+                  Select e).FirstOrDefault
+
+        Return Not op Is Nothing
+    End Function
     Public Function HasScheduleFees(ByVal ScheduleID As Integer) As Boolean
         Dim op = (From e In Entities.ScheduleFixedFees
                   Where e.ScheduleID = ScheduleID).FirstOrDefault

@@ -50,7 +50,7 @@ Public Class SchoolDistrictDeletionValidator
             Me.repository = repository
         End Sub
 
-        Public Overrides Function Validate(<Runtime.InteropServices.Optional(), Runtime.InteropServices.DefaultParameterValue(Nothing)> ByRef dataObject As Object) As Boolean
+        Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
             ' dataObject must be a SchoolDistrict, because it is converted when passed on. Its ID
             ' is the district key that is searched for.
             If CheckSchoolDistricts(dataObject) Then

@@ -39,10 +39,10 @@ Public Class SchoolTrackVacationTemplateRepository
 
         'If the calling user has View rights, then Find and return the record.
         'Otherwise, throw an error to say that View permission has been denied.
-        If CAREData.SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             Return Entities.SchoolTrackVacationTemplates.FirstOrDefault(Function(i) i.ID = id)
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(CAREData.SecurityValidations.ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
 
     End Function
@@ -50,10 +50,10 @@ Public Class SchoolTrackVacationTemplateRepository
     Overrides Function List(Optional id As Integer = 0) As List(Of SchoolTrackVacationTemplate)
         'If the calling user has View rights, then return the List.
         'Otherwise, throw an error to say that View permission has been denied.
-        If CAREData.SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+        If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             Return Entities.SchoolTrackVacationTemplates.OrderByDescending(Function(e) e.StartDate).ToList()
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(CAREData.SecurityValidations.ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -76,7 +76,7 @@ Public Class SchoolTrackVacationTemplateRepository
         'If the calling user has Delete rights, then delete the record
         'and return true (success) or false (failure).
         'Otherwise, throw an error to say that Delete permission has been denied.
-        If CAREData.SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
+        If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
 
             ' Delete any linked records.
             Entities.SchoolTrackVacation_BulkDelete(record.ID)
@@ -87,11 +87,18 @@ Public Class SchoolTrackVacationTemplateRepository
             ' False.
             deletionResults = (Entities.SaveChanges() <> 0)
         Else
-            Throw New CAREData.ModelValidation.ModelValidationException(CAREData.SecurityValidations.ErrorSummary)
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
 
         Return deletionResults
 
+    End Function
+
+    ''' <summary>
+    ''' True when a school track's vacation was made from this vacation template.
+    ''' </summary>
+    Public Function HasSchoolWithVacationTempalte(SchoolTrackVacationTemplateID As Integer) As Boolean
+        Return (Entities.SchoolTrackVacations.FirstOrDefault(Function(e) e.SchoolTrackVacationTemplateID = SchoolTrackVacationTemplateID) IsNot Nothing)
     End Function
 
     ''' <summary>

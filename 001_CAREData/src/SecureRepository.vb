@@ -99,9 +99,10 @@ Public Class SecureRepository
 
         Try
             Dim sprocCommand = CurrentDatastoreConnection.CreateCommand()
-            sprocCommand.CommandText = "spSetUserContextInfo"
-            sprocCommand.CommandType = Data.CommandType.StoredProcedure
-            sprocCommand.Parameters.Add(New SqlClient.SqlParameter("@criUserID", UserID))
+            ' The procedure is a PostgreSQL function, called with its parameter by name.
+            sprocCommand.CommandText = "SELECT * FROM ""spSetUserContextInfo""(""criUserID"" => @criUserID)"
+            sprocCommand.CommandType = Data.CommandType.Text
+            sprocCommand.Parameters.Add(New Npgsql.NpgsqlParameter("criUserID", UserID))
 
             ' The connection stays open across the procedure call and the save, so both run in one
             ' session.

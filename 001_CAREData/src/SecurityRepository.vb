@@ -85,6 +85,21 @@ Public Class SecurityRepository
         Return rightCollection
     End Function
 
+    ''' <summary>
+    ''' The group's rights on every object whose alias starts with filter ("" for all, a kind such
+    ''' as "DATA" or "FORM", or a whole alias such as "DATA All Divisions"), ordered by alias. Each
+    ''' item has ID (the SecurityID), ObjectID, Name, Description and View/Add/Edit/Delete. Nothing
+    ''' when no object matches.
+    ''' </summary>
+    Public Function GetPermissions(ByVal groupName As String, ByVal filter As String) As IList
+        Dim permissions = (From s In Entities.SecurityRights
+                           Where s.Group.Name = groupName And s.Object.Alias.StartsWith(filter)
+                           Order By s.Object.Alias
+                           Select New With {s.ID, s.ObjectID, .Name = s.Object.Alias, s.Object.Description,
+                                            .View = s.CanView, .Add = s.CanAdd, .Edit = s.CanEdit, .Delete = s.CanDelete}).ToList()
+        Return If(permissions.Count = 0, Nothing, permissions)
+    End Function
+
     Public Sub UpdateObjectsViewRights(ByVal objectNames As List(Of String))
         ' Licence info is reloaded first so later lookups see the current licence state.
         LicenseInfo = Utilities.GetLicenseInfo()

@@ -184,6 +184,13 @@ Public Module Utilities
     End Function
 
     ''' <summary>
+    ''' Data types FixDataType takes, numbered as SqlDbType.
+    ''' </summary>
+    Public Enum DataType
+        eDate = SqlDbType.Date
+    End Enum
+
+    ''' <summary>
     ''' Because of On Error Resume Next, a failed conversion returns whatever was last assigned, or
     ''' Nothing. Nothing as input returns Nothing.
     ''' </summary>

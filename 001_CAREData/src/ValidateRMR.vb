@@ -185,7 +185,7 @@ Public Class ValidateRMR
                     ' The rate is rounded to 2 places with Decimal.Round's default banker's
                     ' rounding. For example, 10.00 × 1.25 gives 12.50, and 12.345 would round to
                     ' 12.34.
-                    curMarketRate = Decimal.Round(System.Convert.ToSingle(objWithAge.Rate) * sngMultiplierValue, 2)
+                    curMarketRate = Decimal.Round(CDec(System.Convert.ToSingle(objWithAge.Rate) * sngMultiplierValue), 2)
                 End If
             Next
         End If
@@ -341,7 +341,7 @@ Public Class ValidateRMR
                                 booChild = False
                             End If
                         Else
-                            curMarketRate = Decimal.Round(System.Convert.ToSingle(objWithAge.Rate) * sngMultiplierValue, 2)
+                            curMarketRate = Decimal.Round(CDec(System.Convert.ToSingle(objWithAge.Rate) * sngMultiplierValue), 2)
 
                             ' curMarketRate already has 2 decimals, so this rounding leaves it
                             ' unchanged.

@@ -22,21 +22,21 @@ Public Class AttendanceSheetReport_DradeRen
 #Region "Fetch data"
     Private Sub AttendanceSheetReport_DradeRen_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles MyBase.FetchData
         ' Format phone number
-        Me.Fields("AgencyPhone").Value = CAREWeb.Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
+        Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
 
         ' Form name fields
-        Me.Fields("FamilyName").Value = CAREWeb.Utilities.FixName(Me.Fields("FamilyFirstName").Value, Me.Fields("FamilyLastName").Value, 2)
-        Me.Fields("ChildName").Value = CAREWeb.Utilities.FixName(Me.Fields("ChildFirstName").Value, Me.Fields("ChildLastName").Value, 2)
-        Me.Fields("SpecialistName").Value = CAREWeb.Utilities.FixName(Me.Fields("SpecialistFirstName").Value, Me.Fields("SpecialistLastName").Value, 0)
+        Me.Fields("FamilyName").Value = Utilities.FixName(Me.Fields("FamilyFirstName").Value, Me.Fields("FamilyLastName").Value, 2)
+        Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("ChildFirstName").Value, Me.Fields("ChildLastName").Value, 2)
+        Me.Fields("SpecialistName").Value = Utilities.FixName(Me.Fields("SpecialistFirstName").Value, Me.Fields("SpecialistLastName").Value, 0)
 
         ' Form City, ST Zip
         Me.Fields("AgencyCityStateZip").Value =
-            CAREWeb.Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZipCode").Value, False)
+            Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZipCode").Value, False)
 
-        Me.Fields("ProviderAddress").Value = CAREWeb.Utilities.DefaultIfEmpty(Me.Fields("ProviderAddress1").Value, "") _
-         + " " + CAREWeb.Utilities.DefaultIfEmpty(Me.Fields("ProviderAddress2").Value, "") + " " _
-         + CAREWeb.Utilities.DefaultIfEmpty(Me.Fields("ProviderCity").Value, "") + " " _
-         + CAREWeb.Utilities.FormatField(Me.Fields("ProviderZipCode").Value, "ZipCode")
+        Me.Fields("ProviderAddress").Value = Utilities.DefaultIfEmpty(Me.Fields("ProviderAddress1").Value, "") _
+         + " " + Utilities.DefaultIfEmpty(Me.Fields("ProviderAddress2").Value, "") + " " _
+         + Utilities.DefaultIfEmpty(Me.Fields("ProviderCity").Value, "") + " " _
+         + Utilities.FormatField(Me.Fields("ProviderZipCode").Value, "ZipCode")
 
         ' If there is no due date, the text ends with "on " and nothing after it.
         Dim DueDate As String = ""

@@ -12,8 +12,8 @@ Public Class AttendanceSheetReport_JALLEBEX
 
     Private Sub AttendanceSheetReport_JALLEBEX_FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs) Handles Me.FetchData
         'This event will be fired for each record when a record is fetched from data source i.e. the report is being bound to data rows. The field values can be changed during this event.
-        Me.Fields("FamilyName").Value = Utilities.FixName(Me.Fields("FamilyFirstName").Value, Me.Fields("FamilyLastName").Value, CAREWeb.Utilities.NameFormat.LastFirst)
-        Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("ChildFirstName").Value, Me.Fields("ChildLastName").Value, CAREWeb.Utilities.NameFormat.LastFirst)
+        Me.Fields("FamilyName").Value = Utilities.FixName(Me.Fields("FamilyFirstName").Value, Me.Fields("FamilyLastName").Value, Utilities.NameFormat.LastFirst)
+        Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("ChildFirstName").Value, Me.Fields("ChildLastName").Value, Utilities.NameFormat.LastFirst)
     End Sub
 
     Private Sub AttendanceSheetReport_JALLEBEX_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart

@@ -66,7 +66,7 @@ Public Class AttendanceSheetReport_RENLATIX
         ' Format runs once per day row on the same section object, so the colour is set on both
         ' branches; otherwise a grey row would carry its shading into later days. A HasService of
         ' 0 or a holiday shades the row.
-        If txtHasService.Value = 0 Or CAREWeb.Utilities.IsHoliday(txtCalendarDate.Value) Then
+        If txtHasService.Value = 0 Or Utilities.IsHoliday(txtCalendarDate.Value) Then
             Me.Detail.BackColor = System.Drawing.Color.LightGray
         Else
             Me.Detail.BackColor = System.Drawing.Color.White

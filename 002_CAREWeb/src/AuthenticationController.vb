@@ -169,7 +169,7 @@ Public Class AuthenticationController
     Function updateOldUsers() As ActionResult
         Using db As New CAREEntities
             Dim groupRoles = (From n In db.Groups
-                              Select roleName = n.Name)
+                              Select New With {.roleName = n.Name})
             Dim CareUsers = (From n In db.Users
                              Select Username = n.Logon, pwd = n.Password)
             Dim pwdord As String
@@ -197,7 +197,7 @@ Public Class AuthenticationController
         Dim HostName As String = Dns.GetHostName()
         Dim IPAddress As String = ""
         If Dns.GetHostEntry(HostName).AddressList.Length > 0 Then
-            IPAddress = Dns.GetHostEntry(HostName).AddressList(1).ToString()
+            IPAddress = Dns.GetHostEntry(HostName).AddressList(Math.Min(1, Dns.GetHostEntry(HostName).AddressList.Length - 1)).ToString()
         End If
 
         If IPAddress = "" Then
@@ -242,7 +242,7 @@ Public Class AuthenticationController
         Dim HostName As String = Dns.GetHostName()
         Dim IPAddress As String = ""
         If Dns.GetHostEntry(HostName).AddressList.Length > 0 Then
-            IPAddress = Dns.GetHostEntry(HostName).AddressList(1).ToString()
+            IPAddress = Dns.GetHostEntry(HostName).AddressList(Math.Min(1, Dns.GetHostEntry(HostName).AddressList.Length - 1)).ToString()
         End If
 
         If IPAddress = "" Then

@@ -16,7 +16,7 @@ Public Class CW115Report_200301_DetailListing
 
   End Sub
 
-  Private Sub Detail_Format(sender As Object, eArgs As FetchEventArgs) Handles Detail.Format
+  Private Sub Detail_Format(sender As Object, eArgs As EventArgs) Handles Detail.Format
 
     ' txtBoxDetail is hidden but bound to Box, so each detail row can test its own box number.
     ' Voucher and family columns show only for boxes 46 through 59.
@@ -34,7 +34,7 @@ Public Class CW115Report_200301_DetailListing
 
   End Sub
 
-  Private Sub GroupHeader1_Format(sender As Object, eArgs As FetchEventArgs) Handles GroupHeader1.Format
+  Private Sub GroupHeader1_Format(sender As Object, eArgs As EventArgs) Handles GroupHeader1.Format
 
     If (txtBox.Value >= 46) And (txtBox.Value <= 59) Then
       lblTotal.Visible = True

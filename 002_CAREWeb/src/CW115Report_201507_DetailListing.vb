@@ -19,7 +19,7 @@ Public Class CW115Report_201507_DetailListing
     End Sub
 
     ' shows or hides the voucher detail fields based on the box number
-    Private Sub Detail_Format(sender As Object, eArgs As SectionReport.FetchEventArgs) Handles Detail.Format
+    Private Sub Detail_Format(sender As Object, eArgs As EventArgs) Handles Detail.Format
         ' If the value of txtBoxDetail is between 46 and 59 (inclusive), then...
         If txtBoxDetail.Value >= 46 And txtBoxDetail.Value <= 59 Then
             txtVoucherID.Visible = True
@@ -36,7 +36,7 @@ Public Class CW115Report_201507_DetailListing
     End Sub
 
     ' shows or hides headers based on the value of txtBox
-    Private Sub GroupHeader1_Format(sender As Object, eArgs As SectionReport.FetchEventArgs) Handles GroupHeader1.Format
+    Private Sub GroupHeader1_Format(sender As Object, eArgs As EventArgs) Handles GroupHeader1.Format
         ' Keep this 46 to 59 range the same as in Detail_Format, so the headings line up with the
         ' columns shown.
         If txtBox.Value >= 46 And txtBox.Value <= 59 Then

@@ -13,11 +13,8 @@ Partial Class ChildAbsenceReport
         MyBase.Dispose(disposing)
     End Sub
 
-    <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
-    <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
-    <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
     Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
     'Required by the ActiveReports Designer
     'NOTE: The following procedure is required by the ActiveReports Designer

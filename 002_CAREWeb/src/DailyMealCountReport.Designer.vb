@@ -2060,4 +2060,15 @@ Partial Class DailyMealCountReport
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1, ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents Label119, Label13, Label9, Label8, Label7, Label6, Label5, Label10, Label11, Label14, Label15, Label16, Label17, Label18, Label19, Label20, Label21, Label22, Label23, Label24, Label25, Label26, Label27, Label28, Label29, Label30, Label31, Label2, Label1, Label3, Label34, Label12, Label32, Label33, Label35, Label36, Label38 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ProviderIDHeader, ClassroomIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter1, GroupFooter2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents txtAgencyName, TextBox1, txtTot_L, txtFri_S, txtFri_L, txtFri_B, txtThurs_S, txtThurs_L, txtWed_L, txtTues_B, txtMon_B, txtChildName, txtMon_L, txtMon_S, txtTues_L, txtTues_S, txtWed_B, txtWed_S, txtThurs_B, txtTot_S, txtTot_B, TextBox2, txtHS, TextBox3, Text85 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line6, Line8, Line9, Line10, Line13, Line14, Line15, Line17, Line18, Line19, Line20, Line21, Line22, Line23, Line7, Line11, Line12, Line3, Line4, Line5, Line26, Line27, Line28, Line16, Line1, Line43, Line44, Line45, Line46, Line47, Line48, Line49, Line50, Line51, Line52, Line53, Line54, Line55, Line56, Line57, Line58, Line59, Line24, Line2, Line25, Line29, Line33, Line34, Line35, Line36, Line30, Line31, Line32, Line37, Line38, Line39, Line40 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
+    Private WithEvents Shape2, Shape4, Shape1, Shape3 As GrapeCity.ActiveReports.SectionReportModel.Shape
 End Class

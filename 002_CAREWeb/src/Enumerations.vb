@@ -7,8 +7,8 @@
 Public Module Enumerations
 
     ''' <summary>
-    ''' Numbers are explicit and do not follow the listed order. Every number from 1 to 63 is
-    ''' taken, so a new format needs 64 or above. An unset variable holds 0, which matches no
+    ''' Numbers are explicit and do not follow the listed order. Every number from 1 to 72 is
+    ''' taken, so a new format needs 73 or above. An unset variable holds 0, which matches no
     ''' member here.
     ''' </summary>
     Public Enum AttendanceSheetReportFormat
@@ -79,10 +79,19 @@ Public Module Enumerations
         FENRONOR = 61
         KCSOSII = 62
         JALLEBEX = 63
+        CommunityConnectionsForChildCare = 64
+        PrironoCommunityCollege = 65
+        MinovioCDC = 66
+        EducationalEnrichmentSystem = 67
+        LCOE = 68
+        MOAFMonthly = 69
+        PeninsulaFamilyServices = 70
+        RiverToCoastChildrensServices = 71
+        SouthOfMarketChildrenCenter = 72
     End Enum
 
     ''' <summary>
-    ''' Numbers run 0 to 67 without gaps, in listed order, so the next free number is 68.
+    ''' Numbers run 0 to 69 without gaps, in listed order, so the next free number is 70.
     ''' </summary>
     Public Enum CalledFrom
         ''' <summary>
@@ -157,6 +166,8 @@ Public Module Enumerations
         ProviderPaymentHistoryForm_Print = 65
         DashBoardProviderSearch = 66
         ProviderNonOpDays = 67
+        Search = 68
+        Report = 69
     End Enum
 
     ''' <summary>
@@ -165,6 +176,7 @@ Public Module Enumerations
     ''' </summary>
     Public Enum CertificateReportFormat
         Standard = 1
+        [Default] = 1
         CombinedSchedule = 2
         DradaBex = 3
         IxroTo = 4
@@ -172,6 +184,24 @@ Public Module Enumerations
         Bananas = 6
         ZalveVex = 10
         ZenvoTra = 11
+    End Enum
+
+    ''' <summary>
+    ''' The certificate types of the certificate records (CertificateReportTypeID). NotSet matches none.
+    ''' </summary>
+    Public Enum CertificateReportType
+        NOA = 0
+        NOATermination = 1
+        [Default] = 2
+        CombinedSchedule = 3
+        Family = 4
+        DradaBex = 5
+        IxroTo = 6
+        Agreement = 7
+        ELRATIA_CareNet = 8
+        Bananas = 9
+        RequestforDocument = 10
+        NotSet = 255
     End Enum
 
     Public Enum CheckRegisterReportFormat
@@ -201,6 +231,16 @@ Public Module Enumerations
         ActualCount = 1
         FixedPercentage = 2
     End Enum
+
+    Public Class CriteriaFields
+        Public Enum PrintAddressOption
+            All = 1
+        End Enum
+
+        Public Enum CertificateSortOption
+            LocationThenChild = 1
+        End Enum
+    End Class
 
     ''' <summary>
     ''' Contiguous from 0 to 221, so the next free number is 222. Several members share names
@@ -453,6 +493,22 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
+    ''' The system option DirectDepositExportFormat. TD Bank takes the ACH file (format 2).
+    ''' </summary>
+    Public Enum DirectDepositExportFormats
+        TDBank = 2
+    End Enum
+
+    ''' <summary>
+    ''' The proc's family status filter: 0 terminated, 1 active, 2 both.
+    ''' </summary>
+    Public Enum FamilyMonthlyBillingFilter
+        Terminated = 0
+        Active = 1
+        All = 2
+    End Enum
+
+    ''' <summary>
     ''' Standard is 0, so an unset value selects it. 0 to 23 are all taken, and the next free
     ''' number is 24.
     ''' </summary>
@@ -519,6 +575,20 @@ Public Module Enumerations
         TALREVAN = 8
         ELRATIA = 9
         VALSATRO = 11
+    End Enum
+
+    ''' <summary>
+    ''' The screen's FamilyTerminationStatus choice: 0 both, 1 active, 2 terminated.
+    ''' </summary>
+    Public Enum FamilyTerminationStatus
+        all = 0
+        active = 1
+        terminated = 2
+    End Enum
+
+    Public Enum FENVARIO8501ReportDataSource
+        Enrollment = 0
+        Attendance = 1
     End Enum
 
     Public Enum FamilyRequestForDocumentationReportFormat
@@ -788,6 +858,14 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
+    ''' The payment entry screen's View: 1 one provider's payment, 2 a list across providers.
+    ''' </summary>
+    Public Enum PaymentEntryView
+        Provider = 1
+        List = 2
+    End Enum
+
+    ''' <summary>
     ''' Blue is 0, so an unset colour gives Blue.
     ''' </summary>
     Public Enum PanelColor
@@ -828,6 +906,20 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
+    ''' The system option ProviderNOAFormat (8, Windows, has no name here).
+    ''' </summary>
+    Public Enum ProviderNOAReportFormat
+        [Default] = 1
+        Evvavik = 2
+        TALREVAN = 4
+        MIVORIA = 5
+        Placer = 6
+        GARNOBEX = 7
+        Regular_NonLegacy = 9
+        RateOnly = 10
+    End Enum
+
+    ''' <summary>
     ''' Starts at 1, so an unset value of 0 matches neither format.
     ''' </summary>
     Public Enum PreVoucherProviderPaymentEntryReportFormat
@@ -863,6 +955,21 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
+    ''' The Trustline report's ReportFormat choice.
+    ''' </summary>
+    Public Enum ReportFormats
+        Receipt = 1
+        Reply = 2
+        ReOpen = 3
+        ReOpenSummary = 4
+        ResultStatus = 5
+    End Enum
+
+    Public Enum ReportType
+        RTF = 1
+    End Enum
+
+    ''' <summary>
     ''' Starts at 1, so a value of 0 matches no rate type.
     ''' </summary>
     Public Enum RateTypeName
@@ -879,6 +986,27 @@ Public Module Enumerations
     Public Enum ScheduleDetailView
         Payment = 0
         Fee = 1
+    End Enum
+
+    ''' <summary>
+    ''' Payment technicians are picked from the active specialists (InactiveStatus.Active).
+    ''' </summary>
+    Public Enum SpecialistDepartment
+        PaymentTech = 1
+    End Enum
+
+    Public Class SystemOptionName
+        Public Const NineDataElementsFormat As String = "NineDataElementsFormat"
+    End Class
+
+    ''' <summary>
+    ''' The screen's FamilyTerminationStatus choice as the family fee statement reads it: 0 all,
+    ''' 1 without the terminated, 2 only the terminated.
+    ''' </summary>
+    Public Enum TerminatedAndDeletedStatus
+        All = 0
+        ExcludeTerminated = 1
+        OnlyTerminated = 2
     End Enum
 
     ''' <summary>

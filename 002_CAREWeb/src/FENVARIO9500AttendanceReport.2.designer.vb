@@ -758,4 +758,6 @@ Partial Public Class FENVARIO9500AttendanceReport
         InitializeComponentPart10()
     End Sub
 
+    Private WithEvents SanMateo_Header, SanFranciso_Header As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSubtitle_SanFransico, txtSubtitle_SanMateo As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
 End Class

@@ -21,7 +21,7 @@ Public Class FamilyFeesByClassroomReport
 
         Dim sr As New FamilyFeesByClassroomReport_Duplicates
         sr.DataSource = dsDuplicates
-        sr.DataSource = "TableName"
+        sr.DataMember = "TableName"
         FamilyFeesByClassroomReport_Duplicates.Report = sr
     End Sub
 

@@ -48,12 +48,12 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST112
     Private Sub FamilyNOAReport_DALLAFEN_TALREVAN_ST112_FetchData(sender As Object, eArgs As FetchEventArgs) Handles Me.FetchData
         ' An empty CityState becomes "", so the line still starts with a space before the
         ' formatted zip.
-        Me.Fields("CityStateZipCode").Value = Utilities.DefaultIfEmpty(Me.Fields("CityState").Value, "") & " " & CAREWeb.Utilities.FormatField(Me.Fields("ZipCode").Value, "ZipCode")
+        Me.Fields("CityStateZipCode").Value = Utilities.DefaultIfEmpty(Me.Fields("CityState").Value, "") & " " & Utilities.FormatField(Me.Fields("ZipCode").Value, "ZipCode")
         Me.Fields("HearingCityStateZipCode").Value = Utilities.FixCityStateZip(Me.Fields("HearingCity").Value, Me.Fields("HearingState").Value, Me.Fields("HearingZipCode").Value, False)
         Me.Fields("LocalLegalAidCityStateZipCode").Value = Utilities.FixCityStateZip(Me.Fields("LocalLegalAidCity").Value, Me.Fields("LocalLegalAidState").Value, Me.Fields("LocalLegalAidZipCode").Value, False)
         ' This overwrites the raw phone in place, so later reads of AgencyPhone for this record
         ' get the formatted text.
-        Me.Fields("AgencyPhone").Value = CAREWeb.Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
+        Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
 
     End Sub
 

@@ -11,6 +11,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Image(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String) As MvcHtmlString
@@ -24,6 +25,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Image(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String, ByVal htmlAttributes As Object) As MvcHtmlString
@@ -46,6 +48,7 @@ Public Module HtmlHelperExtension
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="imageName">file name wiht pusf the extension</param>
     ''' 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ImageButton(
                       ByVal helper As HtmlHelper,
                       ByVal imageName As String) As MvcHtmlString
@@ -60,6 +63,7 @@ Public Module HtmlHelperExtension
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="imageName">file name wiht pusf the extension</param>
     ''' 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ImageButton(
                       ByVal helper As HtmlHelper,
                       ByVal imageName As String, ByVal htmlAttributes As Object) As MvcHtmlString
@@ -80,6 +84,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Javascript(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String) As MvcHtmlString
@@ -93,6 +98,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Javascript(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String, ByVal htmlAttributes As Object) As MvcHtmlString
@@ -117,6 +123,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Stylesheet(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String) As MvcHtmlString
@@ -130,6 +137,7 @@ Public Module HtmlHelperExtension
     ''' </summary>
     ''' <param name="helper">HtmlHelper</param>
     ''' <param name="fileName">file name wiht pusf the extension</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Stylesheet(
                       ByVal helper As HtmlHelper,
                       ByVal fileName As String, ByVal htmlAttributes As Object) As MvcHtmlString
@@ -146,6 +154,7 @@ Public Module HtmlHelperExtension
 
     End Function
 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ElementData(
                         ByVal helper As HtmlHelper,
                         ByVal elementName As String,
@@ -163,6 +172,7 @@ Public Module HtmlHelperExtension
     ''' Returns "" for an empty string. It also returns "" for Nothing, because VB compares Nothing
     ''' equal to "".
     ''' </summary>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function TruncateForMemo(
                         ByVal helper As HtmlHelper,
                         Optional ByRef InputString As String = "") As String

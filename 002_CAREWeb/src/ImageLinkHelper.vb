@@ -1,10 +1,12 @@
 Public Module ImageLinkHelper
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ImageLink(
         helper As System.Web.Mvc.HtmlHelper, actionName As String, controllerName As String, imageUrl As String, alternateText As String
         ) As String
         Return ImageLink(helper, actionName, controllerName, imageUrl, alternateText, Nothing, Nothing, Nothing)
     End Function
 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ImageLink(
         helper As System.Web.Mvc.HtmlHelper, actionName As String, controllerName As String, imageUrl As String, alternateText As String,
         routeValues As Object
@@ -12,6 +14,7 @@ Public Module ImageLinkHelper
         Return ImageLink(helper, actionName, controllerName, imageUrl, alternateText, routeValues, Nothing, Nothing)
     End Function
 
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ImageLink(
         helper As System.Web.Mvc.HtmlHelper, actionName As String, controllerName As String, imageUrl As String, alternateText As String,
         routeValues As Object, linkHtmlAttributes As Object, imageHtmlAttributes As Object

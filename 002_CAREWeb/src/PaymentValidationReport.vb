@@ -8,7 +8,7 @@ Public Class PaymentValidationReport
 
     Private Sub PaymentValidationReport_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
         ' Runs per record; the detail ChildName box is bound to this field.
-        Fields("ChildName").Value = CAREWeb.Utilities.FixName(Fields("FirstName").Value, Fields("LastName").Value, 1)
+        Fields("ChildName").Value = Utilities.FixName(Fields("FirstName").Value, Fields("LastName").Value, 1)
     End Sub
 
     Private Sub ReportFooter_Format(sender As Object, e As EventArgs) Handles ReportFooter.Format

@@ -18,7 +18,7 @@ Public Class ProviderLetterReport
 
   Private Sub ProviderLetterReport_FetchData(sender As Object, eArgs As SectionReport.FetchEventArgs) Handles Me.FetchData
     Me.Fields("ProviderAddress").Value = Me.Fields("ProviderAddress1").Value & " " & Me.Fields("ProviderAddress2").Value
-    Me.Fields("ProviderCityStateZip").Value = CAREWeb.Utilities.FixCityStateZip(Me.Fields("ProviderCity").Value, Me.Fields("ProviderState").Value, Me.Fields("ProviderZipCode").Value, False)
+    Me.Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("ProviderCity").Value, Me.Fields("ProviderState").Value, Me.Fields("ProviderZipCode").Value, False)
     ' AgencyCityState is a query column rewritten in place, so it is not declared in
     ' DataInitialize.
     Me.Fields("AgencyCityState").Value = Me.Fields("AgencyCityState").Value & ", " & Me.Fields("AgencyZipCode").Value

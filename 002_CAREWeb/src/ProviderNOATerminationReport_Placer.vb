@@ -843,7 +843,7 @@ Public Class ProviderNOATerminationReport_Placer
         ' Uses the record's CertificateID when the data has that field, and falls back to the
         ' report parameter when it does not.
         Dim CertID As Object = If(Fields("CertificateID") IsNot Nothing, Fields("CertificateID").Value, Parameters("@criCertificateID").Value)
-        Dim ChildFullName As String = CAREWeb.Utilities.FixName(Fields("ChildFirstName").Value, Fields("ChildLastName").Value, 0)
+        Dim ChildFullName As String = Utilities.FixName(Fields("ChildFirstName").Value, Fields("ChildLastName").Value, 0)
 
         ' Set on every format, so an earlier change to the text box does not carry over.
         ChildName.Visible = True

@@ -32,7 +32,7 @@ Public Class SetSecurityRights
             If cntlr.PrimaryRepository IsNot Nothing Then
                 ' Views read the rights from ViewData("SecurityRights"), which is absent when
                 ' there is no repository.
-                cntlr.ViewData("SecurityRights") = cntlr.PrimaryRepository.Rights()
+                cntlr.ViewData("SecurityRights") = cntlr.PrimaryRepository.Rights
             End If
         Catch ex As Exception
             ' A failure is only logged at debug level, and the action still runs without the

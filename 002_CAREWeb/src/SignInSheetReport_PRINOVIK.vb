@@ -16,15 +16,15 @@ Public Class SignInSheetReport_PRINOVIK
 
     Private Sub SignInSheetReportSheetReport_DefaultMonthly_FetchData(ByVal sender As Object, ByVal eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
         Fields("ReportTitle").Value = "PARENT SIGN IN SHEET - " & Fields("MonthName").Value
-        Fields("AgencyPhone").Value = CAREWeb.Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
-        Fields("ProviderPhone").Value = CAREWeb.Utilities.FormatField(Fields("ProviderPhone").Value, "PhoneNumber")
+        Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
+        Fields("ProviderPhone").Value = Utilities.FormatField(Fields("ProviderPhone").Value, "PhoneNumber")
 
         Fields("FamilyName").Value = Fields("ParentName").Value
         Fields("ChildName").Value = Fields("ChildName").Value
-        Fields("SpecialistName").Value = CAREWeb.Utilities.FixName(Fields("SpecialistFirstName").Value, Fields("SpecialistLastName").Value, 0)
-        Fields("AgencyCityStateZip").Value = CAREWeb.Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
+        Fields("SpecialistName").Value = Utilities.FixName(Fields("SpecialistFirstName").Value, Fields("SpecialistLastName").Value, 0)
+        Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
 
-        Fields("ProviderAddress").Value = Fields("ProviderAddress1").Value & " " & Fields("ProviderAddress2").Value & " " & CAREWeb.Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, False)
+        Fields("ProviderAddress").Value = Fields("ProviderAddress1").Value & " " & Fields("ProviderAddress2").Value & " " & Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, False)
         ' CalendarDate must convert with CDate; a null or non-date value throws here and stops the
         ' report.
         Dim DayValue As DayOfWeek = CDate(Fields("CalendarDate").Value).DayOfWeek

@@ -12,6 +12,7 @@ Public Module UrlHelperExtension
     ''' Provide path suffix that locates the asset folder. 
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function ApplicationRoot(
         ByVal helper As UrlHelper
         ) As String
@@ -33,6 +34,7 @@ Public Module UrlHelperExtension
     ''' Provide path suffix that locates CSS folder. 
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Stylesheets(
         ByVal helper As UrlHelper
         ) As String
@@ -47,6 +49,7 @@ Public Module UrlHelperExtension
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
     ''' <param name="StyelsheetFileName">Cascading Style Sheet file name</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Stylesheet(
         ByVal helper As UrlHelper,
         ByVal StyelsheetFileName As String
@@ -61,6 +64,7 @@ Public Module UrlHelperExtension
     ''' Provide path suffix that locates Javascript folder. 
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Scripts(
         ByVal helper As UrlHelper
         ) As String
@@ -74,6 +78,7 @@ Public Module UrlHelperExtension
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
     ''' <param name="ScriptFileName">Javascript file name</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Script(
         ByVal helper As UrlHelper,
         ByVal ScriptFileName As String
@@ -87,6 +92,7 @@ Public Module UrlHelperExtension
     ''' Provide path suffix that locates images folder. 
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Images(
         ByVal helper As UrlHelper
         ) As String
@@ -100,6 +106,7 @@ Public Module UrlHelperExtension
     ''' </summary>
     ''' <param name="helper">UrlHelper</param>
     ''' <param name="ImageFileName">Image file name</param>
+    <System.Runtime.CompilerServices.Extension()> _
     Public Function Image(
         ByVal helper As UrlHelper,
         ByVal ImageFileName As String

@@ -687,6 +687,10 @@ Public Module Utilities
 
     End Function
 
+    Public Function ReplaceValue(ByVal field, ByVal subValue) As Object
+        Return ReplaceValue(field, Nothing, subValue)
+    End Function
+
     Public Function FirstDayOfMonth() As Date
 
         Return FirstDayOfMonth(Date.Today)

@@ -6,7 +6,6 @@ Imports System.Data.Entity.Infrastructure.MappingViews
 
 Namespace Edm_EntityMappingGeneratedViews
     
-    <GeneratedCodeAttribute("Entity Framework Power Tools", "0.9.0.0")>  _
     Partial Friend NotInheritable Class ViewsForBaseEntitySets3f0d5fa230920278155612b1682e372dc16ef3f40bb597472315e659a6829948
         Inherits DbMappingViewCache
         

@@ -2,7 +2,7 @@ Namespace ModelValidation
 Partial Public Class CustomPropertiesValidator
     Inherits ValidatorBase
     Implements ICustomEntityValidator(Of System.Data.Entity.Core.Objects.DataClasses.EntityObject)
-    Implements ICustomEntityValidator(Of Model.ChildProgramSchedule)
+    Implements ICustomEntityValidator(Of ChildProgramSchedule)
 
     Private CAREDataRepository As CAREDataRepository
     Private ObjectControlPropertyRepository As ObjectControlPropertyRepository
@@ -11,6 +11,7 @@ Partial Public Class CustomPropertiesValidator
     Public Sub New(ByRef CAREDataRepository As CAREDataRepository, ByVal objectName As String, Optional errorSummary As String = "")
         Me.CAREDataRepository = CAREDataRepository
         Me.ObjectName = objectName
+        Me.Validations = New List(Of ValidationBase)
         If errorSummary.Length = 0 Then
             Me.ErrorSummary = "There was a problem with the information you submitted:"
         Else
@@ -120,7 +121,7 @@ Partial Public Class CustomPropertiesValidator
         Next
         Return IsValid
     End Function
-    Public Function Validate(ByRef entity As Model.ChildProgramSchedule) As Boolean Implements ICustomEntityValidator(Of Model.ChildProgramSchedule).Validate
+    Public Function Validate(ByRef entity As ChildProgramSchedule) As Boolean Implements ICustomEntityValidator(Of ChildProgramSchedule).Validate
         ' Unlike the overload above, this does not add the failed rule's message to ErrorSummary.
         For Each validation In Me.Validations
             If Not validation.Validate(entity) Then

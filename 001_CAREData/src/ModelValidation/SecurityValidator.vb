@@ -18,6 +18,16 @@ Public Class SecurityValidator
     Public ErrorSummary As String
     Public CancelValidation As Boolean = False
 
+    ''' <summary>
+    ''' The kind of record a data restriction is checked on: CheckUserDataRestrictionRights' ObjectTypeID.
+    ''' </summary>
+    Public Enum RestrictionType
+        Family = 0
+        Provider = 1
+    End Enum
+    Public Const ChildLevel As RestrictionType = RestrictionType.Family
+    Public Const ProviderLevel As RestrictionType = RestrictionType.Provider
+
 #End Region
 
 #Region " Constructors "
@@ -92,7 +102,7 @@ Public Class SecurityValidator
         End If
     End Function
 
-    Public Function CheckUserDataRestrictionRights(UserID As Integer, Action As String, ObjectTypeID As Integer, ObjectID As Integer) As Boolean
+    Public Function CheckUserDataRestrictionRights(UserID As Integer, Action As String, Optional ObjectTypeID As Integer = RestrictionType.Family, Optional ObjectID As Integer = 0) As Boolean
         Dim rights = ObjectID
         Dim FamilySecurity As Object = Nothing
         Dim specificProvider As Object = Nothing

@@ -21,7 +21,7 @@ Public Class SecureController
     Public ValidationErrors As List(Of ControllerValidationHelpers.ClientSideValidationError) = New List(Of ControllerValidationHelpers.ClientSideValidationError)
 
     Protected disposed As Boolean = False
-    Private Log As ILog
+    Private Log As ILog = LogManager.GetLogger(GetType(SecureController))
 
     Public Sub New()
         MyBase.New()
@@ -34,8 +34,6 @@ Public Class SecureController
     Protected Overrides Sub OnActionExecuted(ByVal filterContext As ActionExecutedContext)
 
         Dim method = Reflection.MethodBase.GetCurrentMethod
-        ' Log is assigned only here, so other members that write to Log depend on this having run
-        ' first.
         Log = LogManager.GetLogger(method.DeclaringType)
         Try
             'preserve the user's previous action...

@@ -1,6 +1,7 @@
 Imports System.Web.Mvc
 
-Namespace CAREWeb.Areas.Utilities
+' The area's namespace is not named Utilities: under CAREWeb.Areas that name would hide the Utilities module.
+Namespace CAREWeb.Areas.UtilitiesArea
     Public Class UtilitiesAreaRegistration
         Inherits AreaRegistration
 

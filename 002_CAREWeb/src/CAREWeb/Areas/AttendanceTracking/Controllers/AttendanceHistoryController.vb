@@ -258,7 +258,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
 
                 Me.FormData = FormData
 
-                For Each Val In Me.Validations
+                For Each Val As CAREData.ModelValidation.ValidationBase In Me.Validations
                     If Not Val.Validate(Me.FormData) Then Me.IsValid = False
                 Next
 

@@ -18,7 +18,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
         ''' call so they are already set when it runs.
         ''' </summary>
         Protected Overrides Sub OnActionExecuting(ByVal filterContext As ActionExecutingContext)
-            CAREDataRepository = New CAREDataRepository(CAREContext, User.Identity.Name)
+            CAREDataRepository = New CAREDataRepository(_CAREContext, User.Identity.Name)
             AttendanceSheetStatusEntryRepository = CAREDataRepository.AttendanceSheetStatusEntryRepository
             PrimaryRepository = AttendanceSheetStatusEntryRepository
 

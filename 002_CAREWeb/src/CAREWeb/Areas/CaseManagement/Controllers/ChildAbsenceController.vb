@@ -37,7 +37,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
         <System.Web.Mvc.HttpGet()>
         Function Add(ByVal childID As Integer) As System.Web.Mvc.ActionResult
-            Dim CAV As CustomPropertiesValidation = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
+            Dim CAV As ModelValidation.CustomPropertiesValidator = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
 
             Dim clientSideValidations As New List(Of ModelValidation.ValidationBase)
             clientSideValidations.AddRange(Me.ChildAbsenceRepository.ChildAbsenceValidations.ClientSideValidations)
@@ -52,7 +52,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ' A validation failure here still shows the form, using a blank absence with the
             ' errors recorded. Any other failure leaves the form and redirects.
             Try
-                childAbsence = ChildAbsenceRepository.New
+                childAbsence = ChildAbsenceRepository.[New]
             Catch ex As CAREData.ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, ChildAbsenceRepository)
                 childAbsence = New CAREData.ChildAbsence
@@ -67,7 +67,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
         <System.Web.Mvc.HttpPost()>
         Function Create(ByVal childID As Integer, form As FormCollection) As System.Web.Mvc.ActionResult
-            Dim CAV As CustomPropertiesValidation = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
+            Dim CAV As ModelValidation.CustomPropertiesValidator = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
 
             Dim clientSideValidations As New List(Of ModelValidation.ValidationBase)
             clientSideValidations.AddRange(Me.ChildAbsenceRepository.ChildAbsenceValidations.ClientSideValidations)
@@ -80,7 +80,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim childAbsence As CAREData.ChildAbsence
 
             Try
-                childAbsence = ChildAbsenceRepository.New
+                childAbsence = ChildAbsenceRepository.[New]
             Catch ex As CAREData.ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, ChildAbsenceRepository)
                 childAbsence = New CAREData.ChildAbsence
@@ -143,7 +143,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
         <System.Web.Mvc.HttpGet()>
         Function Edit(ByVal childID As Integer, ByVal childAbsenceID As Integer) As ActionResult
-            Dim CAV As CustomPropertiesValidation = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
+            Dim CAV As ModelValidation.CustomPropertiesValidator = Me.ChildAbsenceRepository.CustomPropertiesValidations.GetCustomProperties("ChildForm", False)
 
             Dim clientSideValidations As New List(Of ModelValidation.ValidationBase)
             clientSideValidations.AddRange(Me.ChildAbsenceRepository.ChildAbsenceValidations.ClientSideValidations)

@@ -88,7 +88,7 @@ Partial Public Class ChildController
             Try 'load the Specialist assigned to the associated family
                 Dim currentChild As Child = ChildRepository.Find(cID)
                 Dim familySpecialist As Specialist = CAREDataRepository.FamilyRepository(0).FamilyPrimarySpecilaist(currentChild.FamilyID)
-                Dim familyLockList As List(Of _8501Queue) = CAREDataRepository._8501QueueRepository().List(currentChild.FamilyID)
+                Dim familyLockList As List(Of FENVARIO8501Queue) = CAREDataRepository._8501QueueRepository().List(currentChild.FamilyID)
                 ' This is 1 when the family has any 8501 queue entry and 0 otherwise, so the view
                 ' gets a number, not a Boolean.
                 ViewData("HasFamilyLockedBy8501") = If(familyLockList.Count > 0, 1, 0)
@@ -164,7 +164,7 @@ Partial Public Class ChildController
 
         Dim c As Child
         Try
-            c = ChildRepository.New
+            c = ChildRepository.[New]
             '======================== As Of Year Info for Dec2Age ======================
             ViewData("ShowFiscalInfo") = False
             ' Fiscal-year age is shown only when the Dec2Age control of frmChild is visible.
@@ -210,7 +210,7 @@ Partial Public Class ChildController
 
         Dim c As Child
         Try
-            c = ChildRepository.New
+            c = ChildRepository.[New]
         Catch ex As ModelValidation.ModelValidationException
             ProcessValidationErrors(ex, ChildRepository)
             Return View("New", New Child)
@@ -321,7 +321,7 @@ Partial Public Class ChildController
             ' Without a family, the blank child gets no family details and the fiscal-age block is
             ' skipped, leaving ShowFiscalInfo unset.
             If Not familyId.HasValue Then
-                c = ChildRepository.New
+                c = ChildRepository.[New]
             Else
                 ' Switches off the family repository's security validation before the lookup.
                 ' Nothing in this controller switches it back on.
@@ -330,7 +330,7 @@ Partial Public Class ChildController
                 Dim selectedFamily As Family = FamilyRepository.Find(familyId)
                 ' c.Family is read on the next lines, so the child must be created from the
                 ' selected family.
-                c = ChildRepository.New(selectedFamily)
+                c = ChildRepository.[New](selectedFamily)
                 ViewData("FamilyID") = familyId
                 ViewData("CalledFromFamily") = True
                 ViewData("FamilyName") = c.Family.PrimaryName

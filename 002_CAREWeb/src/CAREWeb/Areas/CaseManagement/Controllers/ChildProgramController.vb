@@ -75,7 +75,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Try
                 If ChildProgramRepository.SecurityValidations.HasEditRights(ChildProgramRepository.CannotAddMessage, 0) Then
-                    result = ChildProgramRepository.New(True)
+                    result = ChildProgramRepository.[New](True)
                 Else
                     Throw New ModelValidationException(ChildProgramRepository.SecurityValidations.ErrorSummary)
                 End If

@@ -52,7 +52,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Function Create(familyID As Integer, familyEmploymentData As FormCollection) As ActionResult
             Dim newFamilyEmployment As New FamilyEmployment
             Try
-                newFamilyEmployment = _FamilyEmploymentRepository.New()
+                newFamilyEmployment = _FamilyEmploymentRepository.[New]()
             Catch ex As Exception
                 Return View("New", New FamilyEmployment)
             End Try

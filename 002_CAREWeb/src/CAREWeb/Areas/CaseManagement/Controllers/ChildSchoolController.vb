@@ -15,7 +15,7 @@ Public Class ChildSchoolController
 
     ' setup
     Protected Overrides Sub OnActionExecuting(ByVal filterContext As System.Web.Mvc.ActionExecutingContext)
-        CAREDataRepository = New CAREDataRepository(CAREContext, User.Identity.Name)
+        CAREDataRepository = New CAREDataRepository(_CAREContext, User.Identity.Name)
         ChildRepository = CAREDataRepository.ChildRepository()
         ' The route value wins. When it is missing, the query string is used, and 0 means there is
         ' no child.

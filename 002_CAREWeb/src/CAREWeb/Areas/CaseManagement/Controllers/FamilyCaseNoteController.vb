@@ -6,7 +6,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
   <ValidateInput(False)>
   Public Class FamilyCaseNoteController
-    Inherits Code.EntityListController(Of FamilyCaseNote)
+    Inherits EntityListController(Of FamilyCaseNote)
 
 
     Dim FamilyCaseNoteRepository As FamilyCaseNoteRepository

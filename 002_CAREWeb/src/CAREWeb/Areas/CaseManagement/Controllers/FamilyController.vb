@@ -143,7 +143,7 @@ Public Class FamilyController
         ' A validation error from New() still opens the form on a blank family. Any other error
         ' leaves the page.
         Try
-            _Family = FamilyRepository.New()
+            _Family = FamilyRepository.[New]()
         Catch ex As ModelValidationException
             ProcessValidationErrors(ex, FamilyRepository)
             _Family = New Family
@@ -179,7 +179,7 @@ Public Class FamilyController
 
         'If the parent information security category cannot be adjusted...
         Try
-            _Family = FamilyRepository.New()
+            _Family = FamilyRepository.[New]()
         Catch ex As ModelValidationException
             ProcessValidationErrors(ex, FamilyRepository)
             Return View("Add", New Family)
@@ -1531,7 +1531,7 @@ Public Class FamilyController
         Dim _Family As Family
         Try
             _Family = FamilyRepository.Find(id)
-            ViewData("lstTransferChildren") = ChildTransferRepository.ListByFamily(id)
+            ViewData("lstTransferChildren") = ChildTransferRepository.ListByFamily(id, Nothing)
         Catch ex As ModelValidationException
             'Display problems
             ProcessValidationErrors(ex, FamilyRepository)

@@ -34,7 +34,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             securityList.Add("FamilySchoolForm")
             securityList.Add("FamilyStatusForm")
 
-            ViewData("SubFormSecurity") = CAREDataRepository.SecurityRepository().FindAllObjectRights(securityList)
+            ViewData("SubFormSecurity") = CAREDataRepository.SecurityRepository.FindAllObjectRights(securityList)
         End Sub
 
         ' GET: /CaseManagement/FamilyEmployment/CompanyLookUp

@@ -78,7 +78,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("HasDeleteRights") = IIf(PrimaryRepository.SecurityValidations.HasDeleteRights(PrimaryRepository.CannotDeleteMessage), 1, 0)
             ViewData("ErrorMessage_Delete") = "There was a problem with your security rights for this form.:" + PrimaryRepository.CannotDeleteMessage
 
-            ViewData("NativeLanguages") = _CAREDataRepository.NativeLanguages(deceasedHidden:=False).OrderBy(Function(n) n.Name)
+            ViewData("NativeLanguages") = _CAREDataRepository.NativeLanguages(False).OrderBy(Function(n) n.Name)
         End Sub
 
         <HttpPost()>
@@ -180,7 +180,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             validations.AddRange(_FamilyNOARepository.CustomPropertiesValidations.ClientSideValidations())
             ViewData("ClientSideValidations") = validations
             Try
-                FamilyNOA = _FamilyNOARepository.New()
+                FamilyNOA = _FamilyNOARepository.[New]()
             Catch ex As Exception
                 Return View("New", New FamilyNOA)
             End Try
@@ -248,7 +248,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Catch ex As ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                Return View("Show", _FamilyNOARepository.New())
+                Return View("Show", _FamilyNOARepository.[New]())
             End Try
 
             Try
@@ -720,7 +720,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ' list active schedule effective on the EffectiveDate 
             closedSchedules = ScheduleRepository.ChildrenSchedule(parentID, New Nullable(Of DateTime)(effectiveDate))
             ' list all active schedule and get schedule with active schedule on the EffectiveDate that are closed 
-            closedScheduleIDs = ScheduleRepository.ChildrenSchedule(parentID).Except(closedSchedules)
+            closedScheduleIDs = ScheduleRepository.ChildrenSchedule(parentID, Nothing).Except(closedSchedules)
 
             If FamilyNOAChildScheduleTmpRepository.FindByNOAID(id) Is Nothing Then
                 For Each schedule In closedSchedules

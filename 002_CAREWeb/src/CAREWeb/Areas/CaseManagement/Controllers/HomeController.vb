@@ -148,7 +148,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             UserPreferencesRepository = CAREDataRepository.UserPreferencesRepository()
             Dim UserPreference As UserPreference
             Try
-                UserPreference = UserPreferencesRepository.New
+                UserPreference = UserPreferencesRepository.[New]
                 UserPreference.UserID = CAREDataRepository.UserID
                 UserPreference.Name = reportName
                 UserPreference.Value = "true"
@@ -811,7 +811,6 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             sData = query
             Try
                 providers = ProviderRepository.Search(IIf(ProviderID = 0, Nothing, ProviderID),
-                                                      Nothing,
                                                       Nothing,
                                                       Nothing,
                                                       Nothing,

@@ -149,7 +149,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("Mode") = "Add"
             Dim entityRecord As Provider
             Try
-                entityRecord = ProviderRepository.New
+                entityRecord = ProviderRepository.[New]
             Catch ex As CAREData.ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, ProviderRepository)
                 entityRecord = New Provider

@@ -66,7 +66,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("ClientSideValidations").AddRange(validationExceptions)
 
             Try
-                newProvider = ProviderRepository.New()
+                newProvider = ProviderRepository.[New]()
             Catch vEx As ModelValidation.ModelValidationException
                 ProcessValidationErrors(vEx, ProviderRepository)
                 Return View("New", New Provider)
@@ -148,7 +148,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("ClientSideValidations").AddRange(validationExceptions)
 
             Try
-                newProvider = ProviderRepository.New()
+                newProvider = ProviderRepository.[New]()
             Catch vEx As ModelValidation.ModelValidationException
                 ' A validation error still shows the form with an empty provider, while a system
                 ' error leaves the form.

@@ -411,8 +411,8 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
         ''' <returns></returns>
         Function Post(form As FormCollection) As JsonResult
             Try
-                Dim DivisionID As Integer? = DefaultIfEmpty(FixDataType(form("DivisionID"), DataTypes.SqlDbType.Int), 0)
-                Dim UserID As Integer = DefaultIfEmpty(FixDataType(form("UserID"), DataTypes.SqlDbType.Int), 0)
+                Dim DivisionID As Integer? = DefaultIfEmpty(FixDataType(form("DivisionID"), SqlDbType.Int), 0)
+                Dim UserID As Integer = DefaultIfEmpty(FixDataType(form("UserID"), SqlDbType.Int), 0)
 
                 Dim result As Object = _CashReceiptEntryRepository.Post(DivisionID, UserID)
                 Return Json(New With {.success = result})
@@ -551,7 +551,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             End If
             desc &= " " & referenceNumber
 
-            Dim newItem As CashReceiptEntry = _CashReceiptEntryRepository.New(familyID, invoiceID)
+            Dim newItem As CashReceiptEntry = _CashReceiptEntryRepository.[New](familyID, invoiceID)
             newItem.Description = desc
             ViewData("InvoiceBalance") = 0
 
@@ -613,7 +613,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
         <HttpPost()> _
         Function Create(familyID As Integer, invoiceID As Integer?, transactionDate As Date, transactionTypeID As Integer,
                         paymentMethodID As Integer?, referenceNumber As String, transactionAmount As Decimal?, form As FormCollection) As ActionResult
-            Dim item As CashReceiptEntry = _CashReceiptEntryRepository.New(familyID, invoiceID, transactionDate, transactionTypeID, paymentMethodID, referenceNumber, transactionAmount)
+            Dim item As CashReceiptEntry = _CashReceiptEntryRepository.[New](familyID, invoiceID, transactionDate, transactionTypeID, paymentMethodID, referenceNumber, transactionAmount)
             item.AppliedAmount = -DefaultIfEmpty(form("AmountApplied"), 0)  'Posting functionality requires inverted Apply Amounts
             Dim isUpdated As Boolean = TryUpdateModel(item, form)
 
@@ -651,7 +651,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
         ''' <remarks>financial manual 3.1.1.3 PG308</remarks>
         <HttpPost()> _
         Function CreateInvoice(form As FormCollection) As Boolean
-            Dim item As CashReceiptEntry = _CashReceiptEntryRepository.New()  'New needss to set UserID
+            Dim item As CashReceiptEntry = _CashReceiptEntryRepository.[New]()  'New needss to set UserID
             item.AppliedAmount = -DefaultIfEmpty(form("AmountApplied"), 0)  'Enter Applied to Invoice own amount  '2417
             item.PaymentAmount = DefaultIfEmpty(form("TransactionAmount"), 0)  '2417
             If TryUpdateModel(item, form) Then
@@ -734,7 +734,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Dim users As List(Of User)
 
             If item Is Nothing Then
-                item = _CashReceiptEntryRepository.New()
+                item = _CashReceiptEntryRepository.[New]()
                 item.InvoiceID = InvoiceID
                 item.TransactionDate = TransactionDate
                 item.FamilyID = FamilyID

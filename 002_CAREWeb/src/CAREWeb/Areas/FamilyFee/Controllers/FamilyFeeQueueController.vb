@@ -226,7 +226,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
 
             ' New builds an unsaved item for the family. Programs, CareTimes and RateTypes fill
             ' the form's choice lists, the same as in Edit.
-            Dim familyFeeQueueItem As CAREData.FamilyFeeQueueItem = _FamilyFeeQueueRepository.New(familyID)
+            Dim familyFeeQueueItem As CAREData.FamilyFeeQueueItem = _FamilyFeeQueueRepository.[New](familyID)
 
             ViewData("FamilyID") = familyID
             ViewData("Programs") = _CAREDataRepository.Programs()
@@ -246,7 +246,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             ' TryUpdateModel copies the posted values onto the item. It returns False when binding
             ' or validation fails and records the errors in ModelState. Show is rendered either
             ' way, so on failure it holds the posted values and the errors.
-            Dim familyFeeQueueItem As CAREData.FamilyFeeQueueItem = _FamilyFeeQueueRepository.New(familyID)
+            Dim familyFeeQueueItem As CAREData.FamilyFeeQueueItem = _FamilyFeeQueueRepository.[New](familyID)
 
             ' Perform validations
             If TryUpdateModel(familyFeeQueueItem, form.ToValueProvider()) Then

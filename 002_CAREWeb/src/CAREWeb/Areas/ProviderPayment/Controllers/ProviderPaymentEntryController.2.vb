@@ -156,7 +156,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                             startDate As Nullable(Of DateTime),
                             stopDate As Nullable(Of DateTime),
                             PymntView As Nullable(Of Integer)) As ActionResult
-      Dim payEntry As ProviderPaymentEntry = _PPRepository.New(childID, providerID, startDate, stopDate)
+      Dim payEntry As ProviderPaymentEntry = _PPRepository.[New](childID, providerID, startDate, stopDate)
       _PPRepository.CustomPropertiesValidations = New CustomPropertiesValidator(_PPRepository.CAREDataRepository, "ProviderPaymentEditForm", "")
 
       SetClientSideValidations()

@@ -31,14 +31,14 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             If _AttRepository Is Nothing Then _AttRepository = _CAREDataRepository.AttendanceEntryRepository()
             Dim AlertMsg As String = _PPRepository.GetProviderAlerts(ProviderID, StartDate, StopDate)
             Dim SchedAlertMsg As String = _PPRepository.GetProviderScheduleAlerts(childID, ProviderID, StartDate, StopDate)
-            Dim srtScheduleData As String = _PPRepository.GetCalcSchedules(childID, ProviderID, StartDate, StopDate)
+            Dim srtScheduleData As String = String.Join(",", _PPRepository.GetCalcSchedules(childID, ProviderID, StartDate, StopDate))
             ' The dates are wrapped as new nullable values, so the listing gets the same range as
             ' the alerts above.
             Dim AttendanceList As List(Of CAREData.TimeSheetEntry_subAttendance_Item) = _PPRepository.AttendanceListing(New Integer?(childID), ProviderID, New Date?(StartDate.Value), New Date?(StopDate.Value))
             Dim sublist As New TimeSheetEntry_subAttendance_Item
             ' Find returns Nothing when no row has this AttendanceID, and the partial view then
             ' gets a null model.
-            sublist = AttendanceList.Find(Function(e) e.ID = AttendanceID)
+            sublist = AttendanceList.Find(Function(e) e.AttendanceID = AttendanceID)
             ViewData("AlertMsg") = AlertMsg
             ViewData("SchedAlertMsg") = SchedAlertMsg
             Return View("_EnrollmentInformation", sublist)
@@ -287,7 +287,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             If _AttRepository Is Nothing Then _AttRepository = _CAREDataRepository.AttendanceEntryRepository()
 
             ' Re-reads the whole range and picks the single day by its ID.
-            Dim item As CAREData.AttendanceHistoryDisplay = _PPRepository.AttendanceListingDisplay(childID, providerID, startDate, stopdate).Find(Function(m) m.ID = id)
+            Dim item As CAREData.AttendanceHistoryDisplay = _PPRepository.AttendanceListingDisplay(childID, providerID, startDate, stopdate).Find(Function(m) m.TimeSheetEntryAttendance.AttendanceID = id)
 
             Dim ClassroomList As New List(Of CAREData.Classroom)
             ClassroomList.Add(New CAREData.Classroom With {.Name = ""})

@@ -246,7 +246,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
 
             ' Create a list from the supplied data
             Dim attendanceList As List(Of AttendanceHistoryDisplay) = _PPRepository.AttendanceListingDisplay(childID, providerID, startDate, stopdate)
-            Dim row As AttendanceHistoryDisplay = attendanceList.Where(Function(x) x.AttendanceID = AttendanceID).FirstOrDefault
+            Dim row As AttendanceHistoryDisplay = attendanceList.Where(Function(x) x.TimeSheetEntryAttendance.AttendanceID = AttendanceID).FirstOrDefault
             'Classroom List
             Dim classrooms As New List(Of Classroom)
             classrooms.Add(New Classroom() With {.Name = ""})

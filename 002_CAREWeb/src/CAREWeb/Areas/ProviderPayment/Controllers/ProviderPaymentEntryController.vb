@@ -246,6 +246,21 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
 
         End Function
 
+        ''' <summary>
+        ''' The programs the child is in during the period (JSON "programs"), led by a blank entry
+        ''' when includeBlank is True.
+        ''' </summary>
+        Function ChildPrograms(includeBlank As Boolean, childID As Integer?, startDate As Date?, stopDate As Date?) As JsonResult
+            Dim programs As New List(Of Program)
+            If includeBlank Then programs.Add(New Program() With {.Name = ""})
+            programs.AddRange(From p In _CAREDataRepository.Entities.Programs
+                              Where _CAREDataRepository.Entities.ChildPrograms.Any(Function(cp) cp.ProgramID = p.ID And cp.ChildID = childID And
+                                  (cp.StartDate Is Nothing Or cp.StartDate <= stopDate) And (cp.StopDate Is Nothing Or cp.StopDate >= startDate))
+                              Order By p.Name
+                              Select p)
+            Return Json(New With {.programs = programs}, JsonRequestBehavior.AllowGet)
+        End Function
+
 #End Region
     End Class
 End Namespace

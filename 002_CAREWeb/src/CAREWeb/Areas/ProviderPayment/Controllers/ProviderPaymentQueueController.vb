@@ -191,7 +191,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             ' Exception, because the first matching Catch wins.
             Try
 
-                Return Json(New With {.result = _PPRepository.DeleteDetail(providerID, childID, programID, Utilities.FixDataType(startDate, DateTypes.Date), Utilities.FixDataType(stopDate, DateTypes.Date), userID, ID)})
+                Return Json(New With {.result = _PPRepository.DeleteDetail(providerID, childID, programID, Utilities.FixDataType(startDate, DataType.Date), Utilities.FixDataType(stopDate, DataType.Date), userID, ID)})
             Catch ex As CAREData.ModelValidation.ModelValidationException
                 Return Json(New With {.result = -1, .message = ex.Message})
             Catch ex As Exception
@@ -355,7 +355,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
         <HttpPost> _
         Function Hold(providerID As Integer, childID As Integer, programID As Integer, startDate As Date, stopDate As Date, userID As Integer) As JsonResult
             Try
-                Return Json(New With {.result = _PPRepository.Hold(providerID, childID, programID, Utilities.FixDataType(startDate, DateTypes.Date), Utilities.FixDataType(stopDate, DateTypes.Date), userID)})
+                Return Json(New With {.result = _PPRepository.Hold(providerID, childID, programID, Utilities.FixDataType(startDate, DataType.Date), Utilities.FixDataType(stopDate, DataType.Date), userID)})
             Catch ex As CAREData.ModelValidation.ModelValidationException
                 Return Json(New With {.result = -1, .message = ex.Message})
             Catch ex As Exception

@@ -145,7 +145,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Try
 				Header = HeaderRepository.Find(id)
 				If IsNothing(Header) Then
-					Header = HeaderRepository.New(id)
+					Header = HeaderRepository.[New](id)
 				End If
 
 
@@ -190,7 +190,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Try
 				Header = HeaderRepository.Find(Div_ID)
 				If IsNothing(Header) Then
-					Header = HeaderRepository.New(Div_ID)
+					Header = HeaderRepository.[New](Div_ID)
 					recordAdded = True
 				End If
 			Catch ex As ModelValidationException

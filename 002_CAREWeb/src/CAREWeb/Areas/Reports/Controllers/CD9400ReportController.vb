@@ -85,14 +85,14 @@ Public Class CD9400ReportController
     Function DisplayReport(ByVal form As FormCollection) As ActionResult
 
         ' set the report object to the ActiveReport object to use
-        Me.Report = New Models.CD9400Report_Large()
+        Me.Report = New CD9400Report_Large()
 
         ' create the header
         Dim cdRep = HeaderRepository.Find(form("DivisionID"))
         ' A division with no stored header gets one from New for this run. Nothing in this action
         ' saves it.
         If IsNothing(cdRep) Then
-            cdRep = HeaderRepository.New(form("DivisionID"))
+            cdRep = HeaderRepository.[New](form("DivisionID"))
         End If
 
         'Get Site Name from provider table.
@@ -189,7 +189,7 @@ Public Class CD9400ReportController
         Try
             Dim cdRep = HeaderRepository.Find(id)
             If IsNothing(cdRep) Then
-                cdRep = HeaderRepository.New(id)
+                cdRep = HeaderRepository.[New](id)
             End If
             Return View("Header", cdRep)
 
@@ -231,7 +231,7 @@ Public Class CD9400ReportController
             'If the header is nothing, then we need to create the record
             'instead of updating it.
             If IsNothing(header) Then
-                header = HeaderRepository.New(id)
+                header = HeaderRepository.[New](id)
                 ' This flag decides between Create and Update below. A header built by New has not
                 ' been stored yet.
                 isNew = True

@@ -80,7 +80,7 @@ Public Class CD9608BReportController
     Dim headerInfo As CAREData.CD9608BReportHeader = HeaderRepository.Find(CInt(form("DivisionID")))
     If IsNothing(headerInfo) Then
       ' A division with no saved header still gets a header object, so the report can be built.
-      headerInfo = HeaderRepository.New(CInt(form("DivisionID")))
+      headerInfo = HeaderRepository.[New](CInt(form("DivisionID")))
     End If
 
     Dim listOfParams As New List(Of SqlClient.SqlParameter)
@@ -135,7 +135,7 @@ Public Class CD9608BReportController
 
     Dim headerInfo As CAREData.CD9608BReportHeader = HeaderRepository.Find(CInt(form("DivisionID")))
     If IsNothing(headerInfo) Then
-      headerInfo = HeaderRepository.New(CInt(form("DivisionID")))
+      headerInfo = HeaderRepository.[New](CInt(form("DivisionID")))
     End If
 
     Dim listOfParams As New List(Of SqlClient.SqlParameter)
@@ -205,7 +205,7 @@ Public Class CD9608BReportController
 
       If (IsNothing(headerRecord)) Then
 
-        headerRecord = HeaderRepository.New(id)
+        headerRecord = HeaderRepository.[New](id)
 
       End If
 
@@ -241,7 +241,7 @@ Public Class CD9608BReportController
 
       If IsNothing(headerRecord) Then
 
-        headerRecord = HeaderRepository.New(id)
+        headerRecord = HeaderRepository.[New](id)
 
         newRecord = True
 

@@ -70,7 +70,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' When the division has no saved header, an unsaved header from New fills the report
             ' header. Nothing is stored here.
             Dim HeaderRecord As CW115ReportHeader = HeaderRepository.Find(form("DivisionID"))
-            If IsNothing(HeaderRecord) Then HeaderRecord = HeaderRepository.New(form("DivisionID"))
+            If IsNothing(HeaderRecord) Then HeaderRecord = HeaderRepository.[New](form("DivisionID"))
 
             'Gather additional parameters for the report.
             Dim AdditionalParameters As New List(Of SqlParameter)
@@ -255,7 +255,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         Function ModifyHeader(ByVal id As Integer) As ActionResult
             Try
                 Dim pageModel As CW115ReportHeader = HeaderRepository.Find(id)
-                If IsNothing(pageModel) Then pageModel = HeaderRepository.New(id)
+                If IsNothing(pageModel) Then pageModel = HeaderRepository.[New](id)
 
                 Return View("Header", pageModel)
             Catch
@@ -279,7 +279,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 'Retrieve the object from the database.  If it isn't there, then create a new instance of the model
                 pageModel = HeaderRepository.Find(id)
                 If IsNothing(pageModel) Then
-                    pageModel = HeaderRepository.New(id)
+                    pageModel = HeaderRepository.[New](id)
                     ModelIsNew = True
                 End If
             Catch ex As ModelValidationException

@@ -32,7 +32,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmptyListItem("Year", "You must select a year."))
             ' Read after the three rules are added, so the client receives all of them.
             ViewData("ClientSideValidations") = Validator.ClientSideValidations()
-            ViewData("programSource") = CAREData.CAREDataRepository.GetSystemOption("ProgramSource")
+            ViewData("programSource") = CAREDataRepository.GetSystemOption("ProgramSource")
         End Sub
 
         ''' <summary>
@@ -125,12 +125,12 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Return New SqlParameter() {
                                        New SqlParameter("@criStartDate", DateSerial(form("Year"), form("Month"), 1)),
                                        New SqlParameter("@criStopDate", LastDayOfMonth(DateSerial(form("Year"), form("Month"), 1))),
-                                       New SqlParameter("@criDivisionID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)),
-                                       New SqlParameter("@criIncludeChildrenOnLOA", CAREWeb.Utilities.GetCheckboxValue(form("IncludeChildrenOnLOA"))),
-                                       New SqlParameter("@criLimitByChildTermDate", CAREWeb.Utilities.GetCheckboxValue(form("LimitByChildTermDate"))),
-                                       New SqlParameter("@criLimitByFamilyTermDate", CAREWeb.Utilities.GetCheckboxValue(form("LimitByFamilyTermDate"))),
-                                       New SqlParameter("@criRequireActiveSchedule", CAREWeb.Utilities.GetCheckboxValue(form("RequireActiveSchedule"))),
-                                       New SqlParameter("@criDataSource", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DataSource"), SqlDbType.Int), 0))
+                                       New SqlParameter("@criDivisionID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)),
+                                       New SqlParameter("@criIncludeChildrenOnLOA", Utilities.GetCheckboxValue(form("IncludeChildrenOnLOA"))),
+                                       New SqlParameter("@criLimitByChildTermDate", Utilities.GetCheckboxValue(form("LimitByChildTermDate"))),
+                                       New SqlParameter("@criLimitByFamilyTermDate", Utilities.GetCheckboxValue(form("LimitByFamilyTermDate"))),
+                                       New SqlParameter("@criRequireActiveSchedule", Utilities.GetCheckboxValue(form("RequireActiveSchedule"))),
+                                       New SqlParameter("@criDataSource", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DataSource"), SqlDbType.Int), 0))
                                        }
         End Function
 
@@ -147,7 +147,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             For Each element In form.Keys()
                 ' "DetailCheck" is 11 characters, so Right keeps only the suffix after it.
                 If Left(element, 11) = "DetailCheck" Then
-                    If CAREWeb.Utilities.GetCheckboxValue(form.Item(element)) Then
+                    If Utilities.GetCheckboxValue(form.Item(element)) Then
                         ' Each suffix gets its own surrounding commas: ticked boxes 3 and 7 give
                         ' ",3,,7,". With nothing ticked the parameter is an empty string.
                         Boxes = Boxes & "," & Right(element, Len(element) - 11) & ","
@@ -180,7 +180,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             For Each element In form.Keys()
                 If Left(element, 11) = "DetailCheck" Then
-                    If CAREWeb.Utilities.GetCheckboxValue(form.Item(element)) Then
+                    If Utilities.GetCheckboxValue(form.Item(element)) Then
                         Boxes = Boxes & "," & Right(element, Len(element) - 11) & ","
                     End If
                 End If
@@ -232,7 +232,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' SaveHeader runs.
                 Dim header = HeaderRepository.Find(id)
                 If IsNothing(header) Then
-                    header = HeaderRepository.New(id)
+                    header = HeaderRepository.[New](id)
                 End If
 
                 Return View("Header", header)
@@ -262,7 +262,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' Catch below reports it in ErrorSummary.
                 header = HeaderRepository.Find(CInt(id))
                 If IsNothing(header) Then
-                    header = HeaderRepository.New(CInt(id))
+                    header = HeaderRepository.[New](CInt(id))
                     isNew = True
                 End If
 

@@ -61,13 +61,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' Empty filters get fallback values: DivisionID, SpecialistID and CalWORKsStageID
             ' become 0, TerminationStatus becomes 2, and EffectiveDate becomes a database null.
             spParameters = New SqlParameter() {
-                New SqlParameter("@criDivisionID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)),
-                New SqlParameter("@criSpecialistID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), 0)),
-                New SqlParameter("@criCalWORKsStageID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("CalWORKsStageID"), SqlDbType.Int), 0)),
+                New SqlParameter("@criDivisionID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)),
+                New SqlParameter("@criSpecialistID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), 0)),
+                New SqlParameter("@criCalWORKsStageID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("CalWORKsStageID"), SqlDbType.Int), 0)),
                 New SqlParameter("@criStartDate", DateSerial(form("Year"), form("Month"), 1)),
                 New SqlParameter("@criStopDate", LastDayOfMonth(DateSerial(form("Year"), form("Month"), 1))),
-                New SqlParameter("@criTerminationStatus", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("TerminationStatus"), SqlDbType.Int), 2)),
-                New SqlParameter("@criEffectiveDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("EffectiveDate"), SqlDbType.Date), DBNull.Value))
+                New SqlParameter("@criTerminationStatus", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("TerminationStatus"), SqlDbType.Int), 2)),
+                New SqlParameter("@criEffectiveDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("EffectiveDate"), SqlDbType.Date), DBNull.Value))
             }
 
             Dim adParameters As New List(Of SqlParameter)

@@ -57,7 +57,7 @@ Public Class ConsentForEmergencyMedicalTreatmentReportController
         Dim FamilyID As Integer = ChildRepository.Find(id.Value).FamilyID
         ViewData("ChildID") = id
         ViewData("FamilyID") = FamilyID
-        ViewData("UserName") = CareDataRepository.Username()
+        ViewData("UserName") = CareDataRepository.Username
 
 
         Return MyBase.View("_Criteria")

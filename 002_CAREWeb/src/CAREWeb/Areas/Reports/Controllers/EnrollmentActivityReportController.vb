@@ -78,14 +78,14 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' An empty ID falls back to 0, while an empty date falls back to DBNull. The procedure
             ' therefore sees 0 for an unselected ID and NULL for a missing date.
-            parms.Add(New SqlParameter("@criDivisionID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criStartDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value)))
-            parms.Add(New SqlParameter("@criStopDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value)))
-            parms.Add(New SqlParameter("@criProgramGroupID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criProgramID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProgramID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criProviderID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criClassroomID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ClassroomID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criSpecialistID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criDivisionID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criStartDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value)))
+            parms.Add(New SqlParameter("@criStopDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value)))
+            parms.Add(New SqlParameter("@criProgramGroupID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criProgramID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProgramID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criProviderID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criClassroomID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ClassroomID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criSpecialistID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), 0)))
             parms.Add(New SqlParameter("@criSubReport", 0))
 
             Me.Report = New EnrollmentActivityReport

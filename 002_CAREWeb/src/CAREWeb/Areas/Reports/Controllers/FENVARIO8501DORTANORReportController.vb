@@ -125,7 +125,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' the report can read the agency fields below without a null check.
             Dim Header As FENVARIO8501DORTANORReportHeader = HeaderRepository.FindbyProgramGroup(form("DivisionID"), form("ProgramGroupID"))
             If IsNothing(Header) Then
-                Header = HeaderRepository.New(form("DivisionID"), form("ProgramGroupID"))
+                Header = HeaderRepository.[New](form("DivisionID"), form("ProgramGroupID"))
             End If
 
             Dim criteriaGenericList As New List(Of SqlClient.SqlParameter)
@@ -262,7 +262,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 Dim headerRecord As FENVARIO8501DORTANORReportHeader = HeaderRepository.FindbyProgramGroup(id, ProgramGroupID)
                 If IsNothing(headerRecord) Then
-                    headerRecord = HeaderRepository.New(id, ProgramGroupID)
+                    headerRecord = HeaderRepository.[New](id, ProgramGroupID)
                 End If
 
                 Return View("Header", headerRecord)
@@ -286,7 +286,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 headerRecord = HeaderRepository.FindbyProgramGroup(id, formData("ProgramGroupID"))
                 If IsNothing(headerRecord) Then
-                    headerRecord = HeaderRepository.New(id, formData("ProgramGroupID"))
+                    headerRecord = HeaderRepository.[New](id, formData("ProgramGroupID"))
                     createNew = True
                 End If
             Catch ModelValidationExc As ModelValidation.ModelValidationException
@@ -347,7 +347,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' Prefilling the lookup keys on a new record means the later save looks up the
                 ' same fiscal year, division and program group.
                 If IsNothing(accountingEntryRecord) Then
-                    accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.New()
+                    accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.[New]()
                     accountingEntryRecord.DivisionID = DivisionID
                     accountingEntryRecord.FiscalYear = FiscalYear
                     accountingEntryRecord.ProgramGroupID = programgroupID
@@ -358,11 +358,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' The page should still render after a failure, so the validation is cancelled and
                 ' a blank record is shown instead of the stored one.
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.New
+                accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.[New]
             Catch ex As Exception
                 ProcessSystemError(ex)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.New
+                accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.[New]
             End Try
 
             Return View(accountingEntryRecord)
@@ -384,7 +384,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.FindByFiscalProgramGroup(formData("FiscalYear"), id, formData("ProgramGroupID"))
                 If IsNothing(accountingEntryRecord) Then
-                    accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.New(id)
+                    accountingEntryRecord = FENVARIO8501DORTANORReportAccountingEntryRepository.[New](id)
                     createNew = True
                 End If
             Catch ModelValidationExc As ModelValidation.ModelValidationException

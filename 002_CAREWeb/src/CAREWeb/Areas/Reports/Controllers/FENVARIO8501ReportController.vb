@@ -99,7 +99,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             Dim header = HeaderRepository.FindByprogramgroup(CInt(form("DivisionID")), CInt(form("ProgramGroupID")))
             If IsNothing(header) Then
-                header = HeaderRepository.New(CInt(form("DivisionID")), CInt(form("ProgramGroupID")))
+                header = HeaderRepository.[New](CInt(form("DivisionID")), CInt(form("ProgramGroupID")))
             End If
             Dim headerInfo As New List(Of SqlClient.SqlParameter)
             headerInfo.Add(New SqlClient.SqlParameter("_SanMateo", blnSanMateo))
@@ -209,7 +209,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 Dim header = HeaderRepository.FindByprogramgroup(id, programgroupID)
                 If IsNothing(header) Then
-                    header = HeaderRepository.New(id, programgroupID)
+                    header = HeaderRepository.[New](id, programgroupID)
                 End If
                 ViewData("ProgramGroupID") = programgroupID
                 Return View("Header", header)
@@ -227,7 +227,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 current = HeaderRepository.FindByprogramgroup(CInt(id), CInt(formData("ProgramGroupID")))
                 If IsNothing(current) Then
-                    current = HeaderRepository.New(CInt(id), CInt(formData("ProgramGroupID")))
+                    current = HeaderRepository.[New](CInt(id), CInt(formData("ProgramGroupID")))
                     isNew = True
                 End If
             Catch ex As ModelValidation.ModelValidationException
@@ -275,7 +275,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ViewData("FiscalYear") = FiscalYear
                 Dim account = FENVARIO8501ReportAccountingEntryRepository.FindByFiscalProgramGroup(FiscalYear, DivisionID, ProgramGroupID)
                 If IsNothing(account) Then
-                    account = FENVARIO8501ReportAccountingEntryRepository.New()
+                    account = FENVARIO8501ReportAccountingEntryRepository.[New]()
                     account.DivisionID = DivisionID
                     account.FiscalYear = FiscalYear
                     account.ProgramGroupID = ProgramGroupID
@@ -284,11 +284,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Catch ex As ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                Return View(FENVARIO8501ReportAccountingEntryRepository.New)
+                Return View(FENVARIO8501ReportAccountingEntryRepository.[New])
             Catch ex As Exception
                 ProcessSystemError(ex)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                Return View(FENVARIO8501ReportAccountingEntryRepository.New)
+                Return View(FENVARIO8501ReportAccountingEntryRepository.[New])
             End Try
         End Function
 
@@ -304,7 +304,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Try
                 accounting = FENVARIO8501ReportAccountingEntryRepository.FindByFiscalProgramGroup(formData("FiscalYear"), id, formData("ProgramGroupID"))
                 If IsNothing(accounting) Then
-                    accounting = FENVARIO8501ReportAccountingEntryRepository.New(id)
+                    accounting = FENVARIO8501ReportAccountingEntryRepository.[New](id)
                     isNew = True
                 End If
             Catch ex As ModelValidation.ModelValidationException

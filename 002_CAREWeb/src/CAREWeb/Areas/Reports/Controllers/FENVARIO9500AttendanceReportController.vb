@@ -361,7 +361,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' The new entry gets its keys filled in but is not saved here. SaveAccounting
                 ' creates it when the form is posted.
                 If IsNothing(Result) Then
-                    Result = FENVARIO9500ReportAccountingEntryRepository.New
+                    Result = FENVARIO9500ReportAccountingEntryRepository.[New]
                     Result.DivisionID = DivisionID
                     Result.FiscalYear = Year
                     Result.ProgramGroupID = ProgramGroupID
@@ -372,11 +372,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                Return View(FENVARIO9500ReportAccountingEntryRepository.New)
+                Return View(FENVARIO9500ReportAccountingEntryRepository.[New])
             Catch ex As Exception
                 ProcessSystemError(ex)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                Return View(FENVARIO9500ReportAccountingEntryRepository.New)
+                Return View(FENVARIO9500ReportAccountingEntryRepository.[New])
             End Try
 
         End Function

@@ -99,7 +99,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
 			Dim hearder As FENVARIO9500DORTANORReportHeader = HeaderRepository.FindbyProgramGroup(form("DivisionID"), form("ProgramGroupID"))
 			If IsNothing(hearder) Then
-				hearder = HeaderRepository.New(form("DivisionID"), form("ProgramGroupID"))
+				hearder = HeaderRepository.[New](form("DivisionID"), form("ProgramGroupID"))
 
 			End If
 
@@ -206,7 +206,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Try
 				Dim record As FENVARIO9500DORTANORReportHeader = HeaderRepository.FindbyProgramGroup(id, programgroupID)
 				If IsNothing(record) Then
-					record = HeaderRepository.New(id, programgroupID)
+					record = HeaderRepository.[New](id, programgroupID)
 				End If
 				Return View("Header", record)
 			Catch
@@ -223,7 +223,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Try
 				record = HeaderRepository.FindbyProgramGroup(id, formData("ProgramGroupID"))
 				If IsNothing(record) Then
-					record = HeaderRepository.New(id, formData("ProgramGroupID"))
+					record = HeaderRepository.[New](id, formData("ProgramGroupID"))
 					newRecord = True
 				End If
 			Catch se As ModelValidationException
@@ -268,7 +268,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 				ViewData("FiscalYear") = fiscalYear
 				Dim Record As FENVARIO9500DORTANORReportAccountingEntry = FENVARIO9500DORTANORReportAccountingEntryRepository.FindByFiscalProgramGroup(fiscalYear, DivisionID, ProgramGroupID)
 				If IsNothing(Record) Then
-					Record = FENVARIO9500DORTANORReportAccountingEntryRepository.New()
+					Record = FENVARIO9500DORTANORReportAccountingEntryRepository.[New]()
 					Record.DivisionID = DivisionID
 					Record.FiscalYear = fiscalYear
 					Record.ProgramGroupID = ProgramGroupID
@@ -297,7 +297,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Try
 				Record = FENVARIO9500DORTANORReportAccountingEntryRepository.FindByFiscalProgramGroup(CType(formData("FiscalYear"), Date), id, formData("ProgramGroupID"))
 				If IsNothing(Record) Then
-					Record = FENVARIO9500DORTANORReportAccountingEntryRepository.New(id)
+					Record = FENVARIO9500DORTANORReportAccountingEntryRepository.[New](id)
 					newRecord = True
 				End If
 			Catch se As ModelValidationException

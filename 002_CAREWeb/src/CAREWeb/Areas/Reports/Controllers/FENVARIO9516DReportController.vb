@@ -90,7 +90,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             'Set the additional parameters
             Dim header As FENVARIO9516DReportHeader = HeaderRepository.Find(form("DivisionID"))
             If IsNothing(header) Then
-                header = HeaderRepository.New(form("DivisionID"))
+                header = HeaderRepository.[New](form("DivisionID"))
             End If
 
             Dim alAdditionalParameters As New List(Of SqlParameter)
@@ -129,7 +129,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 Dim header As FENVARIO9516DReportHeader = HeaderRepository.Find(id)
 
                 If IsNothing(header) Then
-                    header = HeaderRepository.New(id)
+                    header = HeaderRepository.[New](id)
                 End If
 
                 Return View("Header", header)
@@ -150,7 +150,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 headerRecord = HeaderRepository.Find(CInt(id))
 
                 If IsNothing(headerRecord) Then
-                    headerRecord = HeaderRepository.New(CInt(id))
+                    headerRecord = HeaderRepository.[New](CInt(id))
                     createFlag = True
                 End If
             Catch ex As ModelValidation.ModelValidationException

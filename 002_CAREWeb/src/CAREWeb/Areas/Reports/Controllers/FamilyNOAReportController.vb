@@ -251,7 +251,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
          ' With no effective date, the stop date plus NumberOfDays is used instead. For example, a
          ' stop date of the 20th with NumberOfDays 10 gives the 30th. In that case both StopDate
          ' and NumberOfDays must be present and convertible.
-         Dim effectiveDate As Date = If(form("EffectiveDate") = "", DateAdd(DateInterval.Day, CInt(form("NumberOfDays")), form("StopDate")), form("EffectiveDate"))
+         Dim effectiveDate As Date = If(form("EffectiveDate") = "", DateAdd(DateInterval.Day, CInt(form("NumberOfDays")), CDate(form("StopDate"))), form("EffectiveDate"))
 
          Dim enableNOAFamilyFeeProjection = CareDataRepository.GetSystemOption("EnableNOAFamilyFeeProjection")
          Dim enableNOAFamilyFeeProjection_ZALDEMEX = CareDataRepository.GetSystemOption("EnableCDSSNOAFamilyFeeProjection")

@@ -62,18 +62,18 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             Dim parms As New List(Of SqlParameter)
 
-            parms.Add(New SqlParameter("@criDivisionID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criDivisionID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0)))
             ' SpecialistID and ProviderID fall back to DBNull, unlike the other IDs, which fall
             ' back to 0. Keep that difference when editing, since the procedure receives NULL
             ' rather than 0 for these.
-            parms.Add(New SqlParameter("@criSpecialistID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), DBNull.Value)))
-            parms.Add(New SqlParameter("@criProgramGroupID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0)))
-            parms.Add(New SqlParameter("@criProviderID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), DBNull.Value)))
-            parms.Add(New SqlParameter("@criStartDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value)))
-            parms.Add(New SqlParameter("@criStopDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value)))
+            parms.Add(New SqlParameter("@criSpecialistID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("SpecialistID"), SqlDbType.Int), DBNull.Value)))
+            parms.Add(New SqlParameter("@criProgramGroupID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0)))
+            parms.Add(New SqlParameter("@criProviderID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), DBNull.Value)))
+            parms.Add(New SqlParameter("@criStartDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value)))
+            parms.Add(New SqlParameter("@criStopDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value)))
             ' An empty sort falls back to 1. The _SortBy value below carries the raw form string
             ' instead of this converted integer.
-            parms.Add(New SqlParameter("@criSortOption", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("SortBy"), SqlDbType.Int), 1)))
+            parms.Add(New SqlParameter("@criSortOption", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("SortBy"), SqlDbType.Int), 1)))
 
             Dim familyTermValue As Byte = 0
             ' The form and the procedure use opposite codes: form 0 becomes 2, 1 stays 1, and 2
@@ -88,7 +88,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 Case 2
                     familyTermValue = 0
             End Select
-            parms.Add(New SqlParameter("@criFamilyTerm", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(familyTermValue, SqlDbType.Int), 1)))
+            parms.Add(New SqlParameter("@criFamilyTerm", Utilities.DefaultIfEmpty(Utilities.FixDataType(familyTermValue, SqlDbType.Int), 1)))
 
             Dim childTermValue As Byte = 0
             ' Same reversed mapping as the family status above, with the same handling of missing
@@ -102,9 +102,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                     childTermValue = 0
             End Select
 
-            parms.Add(New SqlParameter("@criChildTerm", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(childTermValue, SqlDbType.Int), 1)))
-            parms.Add(New SqlParameter("@criAgencyOwnedCenter", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("AgencyOwnedCenter"), SqlDbType.Int), 2)))
-            parms.Add(New SqlParameter("@criLanguage", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("Language"), SqlDbType.Int), 2)))
+            parms.Add(New SqlParameter("@criChildTerm", Utilities.DefaultIfEmpty(Utilities.FixDataType(childTermValue, SqlDbType.Int), 1)))
+            parms.Add(New SqlParameter("@criAgencyOwnedCenter", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("AgencyOwnedCenter"), SqlDbType.Int), 2)))
+            parms.Add(New SqlParameter("@criLanguage", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("Language"), SqlDbType.Int), 2)))
             ' The form field is ShowSchedules, while the parameter is @criShowSchedule; keep both
             ' names when renaming.
             parms.Add(New SqlParameter("@criRequireActiveSchedule", Utilities.GetCheckboxValue(form("RequireActiveSchedule"))))

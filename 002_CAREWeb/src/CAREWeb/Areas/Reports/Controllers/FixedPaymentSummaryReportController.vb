@@ -33,7 +33,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         ''' </summary>
         Function DisplayReport(ByVal form As FormCollection) As ActionResult
             Dim sqlParametersList As New List(Of SqlClient.SqlParameter)
-            Dim startDate?(Date), stopDate?(Date)
+            Dim startDate As Date?, stopDate As Date?
             ' Or evaluates every operand. That is harmless here because a missing field compares
             ' equal to "" in Visual Basic.
             If form("Month") Is Nothing Or form("Month") = "" Or form("Year") Is Nothing Or form("Year") = "" Then

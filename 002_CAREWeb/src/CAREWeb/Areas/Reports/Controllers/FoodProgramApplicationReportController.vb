@@ -155,7 +155,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 lclHeaderRecord = HeaderRepository.Find(id)
 
                 If IsNothing(lclHeaderRecord) Then
-                    lclHeaderRecord = HeaderRepository.New(id)
+                    lclHeaderRecord = HeaderRepository.[New](id)
                 End If
 
                 Return View("Header", lclHeaderRecord)
@@ -175,7 +175,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 lclHeaderRecord = HeaderRepository.Find(id)
 
                 If IsNothing(lclHeaderRecord) Then
-                    lclHeaderRecord = HeaderRepository.New(id)
+                    lclHeaderRecord = HeaderRepository.[New](id)
                     lclNewRecord = True
                 End If
 

@@ -90,11 +90,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' The array declared as parms(4) has five slots, 0 to 4. A sixth parameter needs the
             ' bound raised, or assigning index 5 throws IndexOutOfRangeException. An empty
             ' effective date becomes DBNull, and empty IDs become 0.
-            parms(0) = New SqlParameter("@criEffectiveDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("EffectiveDate"), SqlDbType.Date), DBNull.Value))
-            parms(1) = New SqlParameter("@criDivisionID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0))
-            parms(2) = New SqlParameter("@criChildID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ChildID"), SqlDbType.Int), 0))
-            parms(3) = New SqlParameter("@criProgramGroupID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0))
-            parms(4) = New SqlParameter("@criProgramID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProgramID"), SqlDbType.Int), 0))
+            parms(0) = New SqlParameter("@criEffectiveDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("EffectiveDate"), SqlDbType.Date), DBNull.Value))
+            parms(1) = New SqlParameter("@criDivisionID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("DivisionID"), SqlDbType.Int), 0))
+            parms(2) = New SqlParameter("@criChildID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ChildID"), SqlDbType.Int), 0))
+            parms(3) = New SqlParameter("@criProgramGroupID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0))
+            parms(4) = New SqlParameter("@criProgramID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProgramID"), SqlDbType.Int), 0))
 
             Me.Report = New ImmunizationRecordReport
             Me.CriteriaData = form
@@ -131,10 +131,10 @@ Namespace CAREWeb.Areas.Reports.Controllers
             '-----------------------------------------------------------
             ' DisplayReport
             '-----------------------------------------------------------
-            parms(0) = New SqlParameter("@criStartDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value))
-            parms(1) = New SqlParameter("@criStopDate", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value))
+            parms(0) = New SqlParameter("@criStartDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value))
+            parms(1) = New SqlParameter("@criStopDate", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value))
             ' An empty provider falls back to 0, while empty dates fall back to DBNull.
-            parms(2) = New SqlParameter("@criProviderID", CAREWeb.Utilities.DefaultIfEmpty(CAREWeb.Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), 0))
+            parms(2) = New SqlParameter("@criProviderID", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("ProviderID"), SqlDbType.Int), 0))
             Me.Report = New ImmunizationReport_Center
             Me.CriteriaData = form
             Me.StoredProcedureName = "srptImmunizationReport_CenterBased"

@@ -3,7 +3,7 @@ Imports CAREData.ModelValidation.Validations
 
 Namespace CAREWeb.Areas.Reports.Controllers
     Public Class InitialSheetReportController
-        Inherits Global.CAREWeb.ReportController
+        Inherits ReportController
 
         ''' <summary>
         ''' Runs before every action, so each request gets the security settings and the full set of

@@ -222,7 +222,7 @@ Public Class PreVoucherReportController
                     Report = New PreVoucherReport_Detail
                     StoredProcedureName = "srptPreVoucher"
                 Case 4
-                    Report = New PreVoucherReport_SummaryByControlNumber
+                    Report = New VoucherHistoryReport_ControlNumber
                     StoredProcedureName = "srptPreVoucherSummary"
                 Case 5
                     Report = New PreVoucherReport_GrandTotal

@@ -1,6 +1,6 @@
 Imports System.IO
 Namespace CAREWeb.Areas.Reports.Controllers
-    Public Class PreviewReportController : Inherits Global.CAREWeb.ReportController
+    Public Class PreviewReportController : Inherits ReportController
 
         Private _CAREDataRepository As CAREData.CAREDataRepository
 

@@ -184,7 +184,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
         Public Function PrintCountByProviderReport(form As FormCollection) As ActionResult
 
-            Report = New Reports.ProviderPaymentRequestReport_CountByProvider
+            Report = New ProviderPaymentRequestReport_CountByProvider
             StoredProcedureName = "srptProviderPaymentRequest_CountByProvider"
             CriteriaData = form
             Parameters = SetCriteria(form).ToArray
@@ -200,12 +200,12 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' The layout is chosen by a system option, not by the form. Any format other than the
             ' two named ones uses the standard layout.
             If Format = Enumerations.ProviderPaymentRequestReportFormat.TALREVAN Then
-                Report = New Reports.ProviderPaymentRequestReport_TALREVAN
+                Report = New ProviderPaymentRequestReport_TALREVAN
                 StoredProcedureName = "srptProviderPaymentRequest_CARENET"
             ElseIf Format = Enumerations.ProviderPaymentRequestReportFormat.VALSATRO Then
-                Report = New Reports.ProviderPaymentRequestReport_VALSATRO
+                Report = New ProviderPaymentRequestReport_VALSATRO
             Else
-                Report = New Reports.ProviderPaymentRequestReport
+                Report = New ProviderPaymentRequestReport
             End If
 
             StoredProcedureName = "srptProviderPaymentRequest"

@@ -148,7 +148,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
         Dim additionalParameters As New List(Of SqlParameter)
 
-        Me.Report = New Stage1Invoicing_MonthlyActivityDPPReport
+        Me.Report = New Stage1Invoicing_MonthlyActivityOAReport
         Me.CriteriaData = form
         Me.Parameters = parameters.ToArray()
         Me.AdditionalParameters = additionalParameters.ToArray()

@@ -197,7 +197,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                             StoredProcedureName = "srptVoucher"
                         ' This layout uses a different procedure and sends no @criSortBy.
                         Case 4
-                            Report = New VoucherReport_SummaryByControlNumber
+                            Report = New VoucherHistoryReport_ControlNumber
                             StoredProcedureName = "srptVoucherSummary"
                         Case 5
                             Dim strSortBy As String() = form("SortBy").Split(",")

@@ -22,7 +22,7 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             ViewData("ExpirationDate") = Utilities.DecryptExpirationDate(ViewData("LicenseNo").ToString)
 
-            ViewData("CurrentActiveUsers") = GlobalVariables.CurrentActiveUsers
+            ViewData("CurrentActiveUsers") = CAREData.GlobalVariables.CurrentActiveUsers
 
         End Sub
 
@@ -162,6 +162,10 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             Return Json(ViewData("Users"), "text/json", JsonRequestBehavior.AllowGet)
 
+        End Function
+
+        Private Function GetPermissions(rolename As String, filter As String) As IList
+            Return CAREDataRepository.SecurityRepository.GetPermissions(rolename, filter)
         End Function
 
         Private Function GetUsersByRole(rolename As String, ShowInactiveUsers As Boolean) As IEnumerable

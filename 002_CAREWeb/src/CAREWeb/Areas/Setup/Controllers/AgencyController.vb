@@ -416,7 +416,7 @@ Public Class AgencyController
             AgencyImage = ExistingAgencyImage
             previousImage = ExistingAgencyImage.Image
         Else
-            AgencyImage = AgencyImageRepository.New
+            AgencyImage = AgencyImageRepository.[New]
         End If
 
         ' All three file inputs must be posted, even when empty. A missing input yields Nothing,
@@ -487,7 +487,7 @@ Public Class AgencyController
     Public Function AgencyLogo() As ActionResult
         If AgencyImageRepository Is Nothing Then AgencyImageRepository = CAREDataRepository.AgencyImageRepository()
         Dim AgencyImage As AgencyImage
-        AgencyImage = AgencyImageRepository.New
+        AgencyImage = AgencyImageRepository.[New]
 
         Return View("LogoSelection", AgencyImage)
     End Function

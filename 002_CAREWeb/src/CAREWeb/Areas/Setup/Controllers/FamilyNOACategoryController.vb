@@ -40,7 +40,7 @@ Public Class FamilyNOACategoryController
     ''' Only PropertyList fields are copied from the form. A failed bind returns the same instance,
     ''' with the errors left in ModelState.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim bfc As FamilyNOACategory = CType(entityRecord, FamilyNOACategory)
 

@@ -42,7 +42,7 @@ Public Class FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocumentController
     ''' Only the fields named in PropertyList are copied from the form; all others keep their stored
     ''' values.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim NOAdpss_ST110AParticipantOtherDocument As FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument = CType(entityRecord, FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument)
 

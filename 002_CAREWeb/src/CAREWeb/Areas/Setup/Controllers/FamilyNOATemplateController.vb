@@ -32,7 +32,7 @@ Public Class FamilyNOATemplateController
         CustomPropertyObjectName = "SetupFamilyNOATemplateForm"
 
         ' Add the individual validators
-        AddValidator(AddressOf FamilyNOATemplateRepository.FamilyNOATemplateValidator)
+        AddValidator(FamilyNOATemplateRepository.FamilyNOATemplateValidator)
 
         ViewData("SetupItem") = "FamilyNOATemplate"
         ViewData("SetupItemDisplay") = "Family NOA Template"

@@ -44,7 +44,7 @@ Public Class FamilyRequiredDocumentController
     ''' Form fields outside PropertyList are never written to the entry. A failed bind still returns
     ''' the same instance, with the errors left in ModelState.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim famdoc As FamilyRequiredDocument = CType(entityRecord, FamilyRequiredDocument)
 

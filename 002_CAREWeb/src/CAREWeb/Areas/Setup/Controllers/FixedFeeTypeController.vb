@@ -41,7 +41,7 @@ Public Class FixedFeeTypeController
     ''' Only Name and Code are bound; the same instance is returned whether or not the bind
     ''' succeeds.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim fm As FixedFeeType = CType(entityRecord, FixedFeeType)
 

@@ -32,7 +32,7 @@ Public Class FullTimeCutoffByProgramController
         CustomPropertyObjectName = "SetupFullTimeCutoffByProgramForm"
 
         ' Add the individual validators
-        AddValidator(AddressOf FullTimeCutoffByProgramRepository.FullTimeCutoffByProgramValidator)
+        AddValidator(FullTimeCutoffByProgramRepository.FullTimeCutoffByProgramValidator)
 
         ViewData("SetupItem") = "FullTimeCutoffByProgram"
         ViewData("SetupItemDisplay") = "Full-Time Cutoff by Program"

@@ -32,7 +32,7 @@ Public Class FullTimeCutoffController
         CustomPropertyObjectName = "SetupFullTimeCutoffForm"
 
         ' Add the individual validators
-        AddValidator(AddressOf FullTimeCutoffRepository.FullTimeCutoffValidator)
+        AddValidator(FullTimeCutoffRepository.FullTimeCutoffValidator)
 
         ' Unlike the other setup controllers, no column widths are set here.
         ViewData("SetupItem") = "FullTimeCutoff"

@@ -40,7 +40,7 @@ Public Class NoCareReasonController
     ''' Fields outside PropertyList are left untouched; errors from a failed bind stay in
     ''' ModelState.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim icm As NoCareReason = CType(entityRecord, NoCareReason)
 

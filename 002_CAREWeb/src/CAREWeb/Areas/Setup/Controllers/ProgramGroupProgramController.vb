@@ -26,7 +26,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
         Protected Overrides Sub OnActionExecuting(ByVal filterContext As System.Web.Mvc.ActionExecutingContext)
 
             '' setup most addressing repositories
-            CAREDataRepository = New CAREData.CAREDataRepository(DbContext, User.Identity.Name)
+            CAREDataRepository = New CAREData.CAREDataRepository(_CAREContext, User.Identity.Name)
             ' Shares the context of CAREDataRepository.Entities, so it must be created after it.
             ProgramGroupProgramRepository = New CAREData.ProgramGroupProgramRepository(CAREDataRepository.Entities, User.Identity.Name)
 

@@ -32,7 +32,7 @@ Public Class ProviderNOATemplateController
         CustomPropertyObjectName = "SetupProviderNOATemplateForm"
 
         ' Add the individual validators
-        AddValidator(AddressOf ProviderNOATemplateRepository.ProviderNOATemplateValidator)
+        AddValidator(ProviderNOATemplateRepository.ProviderNOATemplateValidator)
 
         ViewData("SetupItem") = "ProviderNOATemplate"
         ViewData("SetupItemDisplay") = "Provider NOA Template"

@@ -42,7 +42,7 @@ Public Class ProviderRequiredDocumentController
     ''' Only Name, Code and PortalCode can change from the form; a failed bind returns the same
     ''' instance.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim fm As ProviderRequiredDocument = CType(entityRecord, ProviderRequiredDocument)
 

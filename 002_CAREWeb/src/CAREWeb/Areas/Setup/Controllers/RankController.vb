@@ -36,7 +36,7 @@ Public Class RankController
         CustomPropertyObjectName = "SetupRankForm"
 
         ' Add the individual validators
-        AddValidator(AddressOf RankRepository.RankValidator)
+        AddValidator(RankRepository.RankValidator)
 
         ViewData("SetupItem") = "Rank"
         ViewData("SetupItemDisplay") = "Rank"

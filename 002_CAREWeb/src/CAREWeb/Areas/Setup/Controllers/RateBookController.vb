@@ -289,7 +289,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
                 result = RateBookDetailRepository.FindByRateBookAndDescription(RateBookID, DescriptionID)
                 If result Is Nothing Then
                     ' Create now
-                    result = RateBookDetailRepository.New
+                    result = RateBookDetailRepository.[New]
                     result.RateBookID = RateBookID
                     result.RateBookDetailDescriptionID = DescriptionID
                     result = RateBookDetailRepository.Create(result)

@@ -27,7 +27,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
         Protected Overrides Sub OnActionExecuting(ByVal filterContext As System.Web.Mvc.ActionExecutingContext)
 
             '' setup most addressing repositories
-            CAREDataRepository = New CAREData.CAREDataRepository(DbContext, User.Identity.Name)
+            CAREDataRepository = New CAREData.CAREDataRepository(_CAREContext, User.Identity.Name)
             ' Built on CAREDataRepository.Entities so both repositories share one context, which
             ' is why it must follow the line above.
             RateTypeRepository = New CAREData.RateTypeRepository(CAREDataRepository.Entities, User.Identity.Name)

@@ -40,7 +40,7 @@ Public Class ScheduleMemoController
     ''' Only PropertyList fields are bound. A failed bind returns the same instance, with its errors
     ''' in ModelState.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim icm As ScheduleMemo = CType(entityRecord, ScheduleMemo)
 

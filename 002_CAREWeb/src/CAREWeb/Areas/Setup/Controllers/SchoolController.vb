@@ -103,7 +103,7 @@ Public Class SchoolController
       Dim SchoolDistrict = SchoolDistrictRepository.Find(parentId)
       Dim SchoolRecord As School
       Try
-        SchoolRecord = SchoolRepository.New
+        SchoolRecord = SchoolRepository.[New]
       Catch valEx As ModelValidation.ModelValidationException
         ProcessValidationErrors(valEx, PrimaryRepository)
         PrimaryRepository.SecurityValidations.CancelValidation = True

@@ -65,7 +65,7 @@ Public Class SchoolDistrictVacationController
             ' The DirectCast to EntityRepository reaches its New(parentId) overload. The fallback
             ' after a validation error calls the parameterless New, which does not receive
             ' parentId.
-            SchoolDistrictVacation = DirectCast(SchoolDistrictVacationRepository, EntityRepository(Of CAREData.SchoolDistrictVacation)).New(parentId)
+            SchoolDistrictVacation = DirectCast(SchoolDistrictVacationRepository, EntityRepository(Of CAREData.SchoolDistrictVacation)).[New](parentId)
         Catch ex As CAREData.ModelValidation.ModelValidationException
             ProcessValidationErrors(ex, PrimaryRepository)
             PrimaryRepository.SecurityValidations.CancelValidation = True

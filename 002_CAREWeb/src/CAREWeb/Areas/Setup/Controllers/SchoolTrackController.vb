@@ -70,7 +70,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
             Dim School = SchoolRepository.Find(parentId)
             Dim TrackRecord As SchoolTrack
             Try
-                TrackRecord = SchoolTrackRepository.New
+                TrackRecord = SchoolTrackRepository.[New]
             Catch valEx As ModelValidationException
                 ProcessValidationErrors(valEx, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
@@ -142,7 +142,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
                 ' call.
                 Me.FormData = FormData
 
-                For Each val In Validations
+                For Each val As CAREData.ModelValidation.ValidationBase In Validations
                     If Not val.Validate(Me.FormData) Then
                         IsValid = False
                     End If

@@ -66,7 +66,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
       Try
         ' If creating a new record raises a validation error, the errors are recorded and creation
         ' is retried with validation cancelled.
-        TrackVacationRecord = SchoolTrackVacationRepository.New
+        TrackVacationRecord = SchoolTrackVacationRepository.[New]
       Catch valEx As ModelValidationException
         ProcessValidationErrors(valEx, PrimaryRepository)
         PrimaryRepository.SecurityValidations.CancelValidation = True

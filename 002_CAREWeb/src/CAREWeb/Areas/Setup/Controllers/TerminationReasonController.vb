@@ -41,7 +41,7 @@ Public Class TerminationReasonController
     ''' Only Name and Code are bound; a failed bind returns the same instance, with its errors in
     ''' ModelState.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim ipm As TerminationReason = CType(entityRecord, TerminationReason)
 

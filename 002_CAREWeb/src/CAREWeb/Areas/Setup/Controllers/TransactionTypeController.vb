@@ -42,7 +42,7 @@ Public Class TransactionTypeController
     ''' Only Name, Code and ShowInCashReceiptEntry are taken from the form; a failed bind returns
     ''' the same instance.
     ''' </summary>
-    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As [Object]
+    Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
         Dim xyz As TransactionType = CType(entityRecord, TransactionType)
 

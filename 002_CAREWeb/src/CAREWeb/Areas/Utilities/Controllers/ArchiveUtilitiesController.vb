@@ -3,7 +3,7 @@ Imports CAREData
 Imports CAREData.ModelValidation
 imports CAREData.ModelValidation.Validations
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
     ''' <summary>
     ''' Shows the archive page and runs the archive procedures for family fees and voucher history.
     ''' </summary>

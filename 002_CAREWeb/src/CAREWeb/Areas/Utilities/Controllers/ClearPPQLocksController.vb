@@ -2,7 +2,7 @@ Imports System.Web.Mvc
 Imports CAREData
 
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 Public Class ClearPPQLocksController
     Inherits SecureController
 

@@ -5,7 +5,7 @@ Imports CAREData.ModelValidation
 imports CAREData.ModelValidation.Validations
 
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 ''' <summary>
 ''' Creates a batch of compliance tasks from the form criteria in a single stored procedure call.
 ''' </summary>

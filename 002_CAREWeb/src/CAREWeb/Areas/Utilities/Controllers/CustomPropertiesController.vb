@@ -2,7 +2,7 @@ Imports System.Web.Mvc
 Imports CAREData
 Imports CAREData.ModelValidation
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
     Public Class CustomPropertiesController
         Inherits SecureController
@@ -49,7 +49,7 @@ Namespace CAREWeb.Areas.Utilities.Controllers
             BoolPropVal.Add(0, "False")
             ViewData("BoolPropVal") = BoolPropVal.ToList
             Try
-                Dim Model = ObjectControlPropertyRepository.New(ObjectControlID)
+                Dim Model = ObjectControlPropertyRepository.[New](ObjectControlID)
                 ViewData("ObjectControlName") = Model.ObjectControl.CARENETControlName
                 Return View("Add", Model)
             Catch ex As ModelValidationException
@@ -67,7 +67,7 @@ Namespace CAREWeb.Areas.Utilities.Controllers
         Function Create(ByVal ObjectControlID As Integer, ByVal form As FormCollection) As ActionResult
             Dim Model As New ObjectControlProperty
             Try
-                Model = ObjectControlPropertyRepository.New(ObjectControlID)
+                Model = ObjectControlPropertyRepository.[New](ObjectControlID)
             Catch ex As Exception
                 ViewData("ErrorSummary") = ex.Message
                 Return View("Add")

@@ -5,7 +5,7 @@ Imports CAREWeb.ModelExtensions
 Imports CAREData
 Imports CAREData.ModelValidation
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
     Public Class Family9600SignatureQueueController
         Inherits EntityListController(Of MELRATIA9600)

@@ -4,7 +4,7 @@ Imports System.Web.Security
 Imports System.Data.Entity.Core
 Imports CAREData
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
     Public Class GroupController
         Inherits SecureController
 
@@ -133,9 +133,9 @@ Namespace CAREWeb.Areas.Utilities.Controllers
 
             'Save Changes
             Dim _CAREEntityConnection = CType(CAREDataRepository.Entities.Connection, EntityClient.EntityConnection)
-            Dim _CAREDbConnection As Common.DbConnection = _CAREEntityConnection.StoreConnection
+            Dim _CAREDbConnection As System.Data.Common.DbConnection = _CAREEntityConnection.StoreConnection
             Try
-                Dim _CAREContextInfo As Common.DbCommand = _CAREDbConnection.CreateCommand()
+                Dim _CAREContextInfo As System.Data.Common.DbCommand = _CAREDbConnection.CreateCommand()
 
                 _CAREContextInfo.CommandText = "spSetUserContextInfo"
                 _CAREContextInfo.CommandType = CommandType.StoredProcedure

@@ -5,7 +5,7 @@ Imports System.Web.Mvc
 Imports System.Reflection
 Imports log4net
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
     Public Class SMSReceiveUtilityController
         Inherits Controller
         Private Log As ILog

@@ -9,7 +9,7 @@ Imports System.Configuration
 Imports System.Text.RegularExpressions
 Imports Flurl.Http
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
     ''' <summary>
     ''' Staff screen for filtering families or providers, picking SMS templates, sending texts and
     ''' moving families between specialists.

@@ -6,7 +6,7 @@ Imports System.Web.Security
 Imports CAREData
 Imports CAREData.ModelValidation
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
     Public Class SecurityController
         Inherits SecureController

@@ -1,7 +1,7 @@
 Imports System.Web.Mvc
 Imports CAREData
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 Public Class SpecialistTransferController
 	Inherits SecureController
 

@@ -3,7 +3,7 @@ Imports CAREData
 Imports CAREData.ModelValidation
 imports CAREData.ModelValidation.Validations
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
     ''' <summary>
     ''' Shows the import page and loads a first-stage invoicing spreadsheet through
     ''' Stage1InvoicingRepository.

@@ -6,7 +6,7 @@ Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
 
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 Public Class SystemOptionController
     Inherits SecureController
 

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Imports CAREData.DatabaseUtilities
 Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 Public Class UpdateUtilitiesController
     Inherits SecureController
 

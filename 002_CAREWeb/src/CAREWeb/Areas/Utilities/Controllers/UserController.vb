@@ -5,7 +5,7 @@ Imports CAREData
 Imports CAREData.ModelValidation
 Imports CAREData.SecureRepository
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
 Public Class UserController
     Inherits EntityController(Of CAREData.User)

@@ -1,7 +1,7 @@
 Imports System.Web.Mvc
 Imports CAREData
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 ''' <summary>
 ''' Lists, adds, edits and deletes one user's rights on single families or providers. Both kinds
 ''' appear as UserRestrictedRightsItem. ObjectTypeID 0 means a family, and any other value means a

@@ -5,7 +5,7 @@ Imports CAREWeb.ModelExtensions
 Imports CAREData
 Imports CAREData.ModelValidation
 
-Namespace CAREWeb.Areas.Utilities.Controllers
+Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
     Public Class _8501QueueController
         Inherits EntityListController(Of FENVARIO8501Queue)

@@ -97,7 +97,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
             Try
                 ' A record dated today is stored each time Add is opened, before the user enters
                 ' anything.
-                autoCreateEntity = ProviderRequestForDocumentationRepository.New()
+                autoCreateEntity = ProviderRequestForDocumentationRepository.[New]()
                 autoCreateEntity.ProviderID = parentId
                 autoCreateEntity.CreationDate = DateTime.Today
                 autoCreateEntity.EffectiveDate = DateTime.Today
@@ -107,7 +107,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 ProcessValidationErrors(ex, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
                 ' The fallback entity is unsaved and has no ProviderID or dates set.
-                autoCreateEntity = ProviderRequestForDocumentationRepository.New()
+                autoCreateEntity = ProviderRequestForDocumentationRepository.[New]()
             End Try
             Return View("Show", autoCreateEntity)
         End Function

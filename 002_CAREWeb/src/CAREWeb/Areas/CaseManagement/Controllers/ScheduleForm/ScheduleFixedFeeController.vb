@@ -123,13 +123,13 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
             ViewData("parentId") = parentId
             Dim scheduleFixedFee As ScheduleFixedFee
             Try
-                scheduleFixedFee = ScheduleFixedFeeRepository.New(parentId)    '*** use the New() function to get a new blank record, not the db Create() function
+                scheduleFixedFee = ScheduleFixedFeeRepository.[New](parentId)    '*** use the New() function to get a new blank record, not the db Create() function
             Catch ex As ModelValidationException
                 ' The second New() runs with security validation cancelled so the form still gets
                 ' a blank record after the errors are recorded.
                 ProcessValidationErrors(ex, PrimaryRepository)
                 PrimaryRepository.SecurityValidations.CancelValidation = True
-                scheduleFixedFee = ScheduleFixedFeeRepository.New(parentId)    '*** use the New() function to get a new blank record, not the db Create() function
+                scheduleFixedFee = ScheduleFixedFeeRepository.[New](parentId)    '*** use the New() function to get a new blank record, not the db Create() function
             End Try
             Return View(scheduleFixedFee)
         End Function

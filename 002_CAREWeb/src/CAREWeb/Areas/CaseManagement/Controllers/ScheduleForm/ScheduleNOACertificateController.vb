@@ -23,7 +23,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
         ''' MyBase.OnActionExecuting so the base class sees the primary repository and validator.
         ''' </summary>
         Protected Overrides Sub OnActionExecuting(ByVal filterContext As System.Web.Mvc.ActionExecutingContext)
-            CAREDataRepository = New CAREData.CAREDataRepository(CAREContext, User.Identity.Name)
+            CAREDataRepository = New CAREData.CAREDataRepository(_CAREContext, User.Identity.Name)
 
             Dim parentId As Integer = filterContext.RouteData.Values.Item("parentId")
 

@@ -19,7 +19,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
 #Region "ScheduleOtherRate"
 
         Protected Overrides Sub OnActionExecuting(ByVal filterContext As System.Web.Mvc.ActionExecutingContext)
-            CAREDataRepository = New CAREData.CAREDataRepository(CAREContext, User.Identity.Name)
+            CAREDataRepository = New CAREData.CAREDataRepository(_CAREContext, User.Identity.Name)
 
             Dim parentId As Integer = filterContext.RouteData.Values.Item("parentId")
 

@@ -1,0 +1,1 @@
+<%@ Application Inherits="CAREWeb.MvcApplication" Language="VB" %>

@@ -1,0 +1,32 @@
+<%@ Page Title="Sign in" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Sign in</h2>
+    <% If TempData("error") IsNot Nothing Then %>
+    <div class="<%= Html.AttributeEncode(TempData("error_type")) %>"><%= TempData("error") %></div>
+    <% End If %>
+    <% If ViewData("ExpirationDate") IsNot Nothing Then %>
+    <div class="license">
+        <% If ViewData("LicExpired") Then %>
+        <p>The software license expired on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact NordaDex, Inc. to obtain a new license.</p>
+        <% ElseIf ViewData("DaysFromLicExpiration") <= 31 Then %>
+        <p>The software license will expire in <%= Html.Encode(ViewData("DaysFromLicExpiration")) %> day(s), on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact NordaDex, Inc. to obtain a new license.</p>
+        <% End If %>
+        <% If ViewData("CurrentActiveUsers") > ViewData("MaxActiveUsers") Then %>
+        <p>The license allows <%= Html.Encode(ViewData("MaxActiveUsers")) %> active user(s); <%= Html.Encode(ViewData("CurrentActiveUsers")) %> are signed in.</p>
+        <% End If %>
+    </div>
+    <% End If %>
+    <form method="post" action="<%= Url.Action("Login", "Authentication", New With {.Area = ""}) %>">
+        <p><label for="username">User name</label> <input type="text" id="username" name="username" /></p>
+        <p><label for="password">Password</label> <input type="password" id="password" name="password" /></p>
+        <input type="hidden" name="ReturnUrl" value="<%= Html.AttributeEncode(ViewData("ReturnUrl")) %>" />
+        <input type="hidden" name="LicExpired" value="<%= Html.AttributeEncode(ViewData("LicExpired")) %>" />
+        <input type="hidden" name="DaysFromExpiration" value="<%= Html.AttributeEncode(ViewData("DaysFromLicExpiration")) %>" />
+        <p><input type="submit" value="Sign in" />
+            <input type="submit" value="Change password" formmethod="get" formaction="<%= Url.Action("ForcePasswordChange", "Authentication", New With {.Area = ""}) %>" /></p>
+    </form>
+    <p class="version">Version <%= Html.Encode(TempData("Version")) %>
+    <% If TempData("IsVersionConflict") Then %>
+        (web application <%= Html.Encode(TempData("VersionWeb")) %>: the versions differ)
+    <% End If %></p>
+</asp:Content>

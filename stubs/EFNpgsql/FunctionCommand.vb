@@ -1,0 +1,287 @@
+' Stands in for an Entity Framework 6 provider for PostgreSQL (NuGet serves none), written for this project:
+' the command EF runs for a function import. It is an NpgsqlCommand, except for an import that returns no rows:
+' EF reads the rows it affected from the reader, and SQL Server counts the rows a procedure changed, so the
+' function's own integer result (its count) is handed back as RecordsAffected of an empty reader.
+' OUT/INOUT values reach the output parameters through Npgsql as the function's row is read.
+Imports System.Data.Common
+Imports Npgsql
+
+Friend NotInheritable Class FunctionCommand
+    Inherits DbCommand
+    Implements ICloneable
+
+    Private ReadOnly _inner As NpgsqlCommand
+    Private ReadOnly _nonQuery As Boolean
+
+    Friend Sub New(inner As NpgsqlCommand, nonQuery As Boolean)
+        _inner = inner
+        _nonQuery = nonQuery
+    End Sub
+
+    Public Function Clone() As Object Implements ICloneable.Clone
+        Return New FunctionCommand(_inner.Clone(), _nonQuery)
+    End Function
+
+    Public Overrides Function ExecuteNonQuery() As Integer
+        Using r = ExecuteDbDataReader(CommandBehavior.Default)
+            Return r.RecordsAffected
+        End Using
+    End Function
+
+    Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
+        If Not _nonQuery Then Return _inner.ExecuteReader(behavior)
+        Dim count = -1
+        Using r = _inner.ExecuteReader()
+            If r.Read() AndAlso r.FieldCount = 1 AndAlso Not r.IsDBNull(0) AndAlso
+               Not _inner.Parameters.Cast(Of NpgsqlParameter)().Any(Function(p) p.Direction <> ParameterDirection.Input AndAlso p.ParameterName = r.GetName(0)) Then
+                Dim v = r.GetValue(0)
+                If TypeOf v Is Integer OrElse TypeOf v Is Long OrElse TypeOf v Is Short Then count = CInt(v)
+            End If
+        End Using
+        Return New CountReader(count)
+    End Function
+
+    Public Overrides Function ExecuteScalar() As Object
+        Return _inner.ExecuteScalar()
+    End Function
+
+    Public Overrides Sub Prepare()
+        _inner.Prepare()
+    End Sub
+
+    Public Overrides Sub Cancel()
+        _inner.Cancel()
+    End Sub
+
+    Protected Overrides Function CreateDbParameter() As DbParameter
+        Return _inner.CreateParameter()
+    End Function
+
+    Public Overrides Property CommandText As String
+        Get
+            Return _inner.CommandText
+        End Get
+        Set(value As String)
+            _inner.CommandText = value
+        End Set
+    End Property
+
+    Public Overrides Property CommandTimeout As Integer
+        Get
+            Return _inner.CommandTimeout
+        End Get
+        Set(value As Integer)
+            _inner.CommandTimeout = value
+        End Set
+    End Property
+
+    Public Overrides Property CommandType As CommandType
+        Get
+            Return _inner.CommandType
+        End Get
+        Set(value As CommandType)
+            _inner.CommandType = value
+        End Set
+    End Property
+
+    Public Overrides Property UpdatedRowSource As UpdateRowSource
+        Get
+            Return _inner.UpdatedRowSource
+        End Get
+        Set(value As UpdateRowSource)
+            _inner.UpdatedRowSource = value
+        End Set
+    End Property
+
+    Public Overrides Property DesignTimeVisible As Boolean
+        Get
+            Return _inner.DesignTimeVisible
+        End Get
+        Set(value As Boolean)
+            _inner.DesignTimeVisible = value
+        End Set
+    End Property
+
+    Protected Overrides Property DbConnection As DbConnection
+        Get
+            Return _inner.Connection
+        End Get
+        Set(value As DbConnection)
+            _inner.Connection = DirectCast(value, NpgsqlConnection)
+        End Set
+    End Property
+
+    Protected Overrides Property DbTransaction As DbTransaction
+        Get
+            Return _inner.Transaction
+        End Get
+        Set(value As DbTransaction)
+            _inner.Transaction = DirectCast(value, NpgsqlTransaction)
+        End Set
+    End Property
+
+    Protected Overrides ReadOnly Property DbParameterCollection As DbParameterCollection
+        Get
+            Return _inner.Parameters
+        End Get
+    End Property
+End Class
+
+' The reader of an import that returns no rows: no rows, only the count.
+Friend NotInheritable Class CountReader
+    Inherits DbDataReader
+
+    Private ReadOnly _count As Integer
+    Private _closed As Boolean
+
+    Friend Sub New(count As Integer)
+        _count = count
+    End Sub
+
+    Public Overrides ReadOnly Property RecordsAffected As Integer
+        Get
+            Return _count
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property IsClosed As Boolean
+        Get
+            Return _closed
+        End Get
+    End Property
+
+    Public Overrides Sub Close()
+        _closed = True
+    End Sub
+
+    Public Overrides Function Read() As Boolean
+        Return False
+    End Function
+
+    Public Overrides Function NextResult() As Boolean
+        Return False
+    End Function
+
+    Public Overrides ReadOnly Property HasRows As Boolean
+        Get
+            Return False
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property FieldCount As Integer
+        Get
+            Return 0
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Depth As Integer
+        Get
+            Return 0
+        End Get
+    End Property
+
+    Public Overrides Function GetEnumerator() As IEnumerator
+        Return New List(Of Object)().GetEnumerator()
+    End Function
+
+    Public Overrides Function GetSchemaTable() As DataTable
+        Return New DataTable()
+    End Function
+
+    ' There is no row, so there is no value to get.
+    Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
+        Get
+            Return GetValue(ordinal)
+        End Get
+    End Property
+
+    Default Public Overrides ReadOnly Property Item(name As String) As Object
+        Get
+            Return GetValue(0)
+        End Get
+    End Property
+
+    Public Overrides Function GetValue(ordinal As Integer) As Object
+        Throw New InvalidOperationException("The function returned no rows.")
+    End Function
+
+    Public Overrides Function GetValues(values() As Object) As Integer
+        Return GetValue(0)
+    End Function
+
+    Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetName(ordinal As Integer) As String
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetOrdinal(name As String) As Integer
+        Return GetValue(0)
+    End Function
+
+    Public Overrides Function GetDataTypeName(ordinal As Integer) As String
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetFieldType(ordinal As Integer) As Type
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetByte(ordinal As Integer) As Byte
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetChar(ordinal As Integer) As Char
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetDateTime(ordinal As Integer) As Date
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetDouble(ordinal As Integer) As Double
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetFloat(ordinal As Integer) As Single
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetGuid(ordinal As Integer) As Guid
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetInt16(ordinal As Integer) As Short
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetInt32(ordinal As Integer) As Integer
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetInt64(ordinal As Integer) As Long
+        Return GetValue(ordinal)
+    End Function
+
+    Public Overrides Function GetString(ordinal As Integer) As String
+        Return GetValue(ordinal)
+    End Function
+End Class
