@@ -14,7 +14,11 @@ as_pg() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi
 psql_as() { local user=$1 db=$2; shift 2; as_pg "$BIN/psql" -h "$DATA" -p "$PORT" -U "$user" -d "$db" -v ON_ERROR_STOP=1 -qAt "$@"; }
 
 mkdir -p "$DATA"
-if [ "$(id -u)" = 0 ]; then chmod o+x . .run; chown postgres: "$DATA"; chmod 700 "$DATA"; fi
+if [ "$(id -u)" = 0 ]; then
+  # The postgres user must be able to pass through the folders above its data folder.
+  d=$DATA; while [ "$d" != / ]; do d=$(dirname "$d"); runuser -u postgres -- test -x "$d" || chmod o+x "$d"; done
+  chown postgres: "$DATA"; chmod 700 "$DATA"
+fi
 if [ ! -s "$DATA/PG_VERSION" ]; then
   as_pg "$BIN/initdb" -D "$DATA" -U postgres -E UTF8 --no-locale --auth-local=trust --auth-host=scram-sha-256 >/dev/null
 fi

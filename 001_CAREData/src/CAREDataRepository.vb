@@ -1714,6 +1714,16 @@ Partial Public Class CAREDataRepository
     End Function
 
     ''' <summary>
+    ''' The specialists that are the primary specialist of some family, by name.
+    ''' </summary>
+    Public Function FamilyPrimarySpecialist() As List(Of Specialist)
+        Return (From s In Entities.Specialists
+                Where Entities.FamilySpecialists.Any(Function(f) f.SpecialistID = s.ID And f.PrimarySpecialist = True)
+                Order By s.LastName, s.FirstName
+                Select s).ToList
+    End Function
+
+    ''' <summary>
     ''' The Optional Integer parameters default to 0 here. inactiveToInclude only takes effect in
     ''' the Active branch.
     ''' </summary>

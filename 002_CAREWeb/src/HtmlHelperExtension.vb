@@ -1,6 +1,7 @@
 Imports System.Web.Mvc
 Imports System.Web.Routing
 
+Namespace Helpers
 Public Module HtmlHelperExtension
     Private urlHelper As UrlHelper
 
@@ -219,3 +220,4 @@ Public Module HtmlHelperExtension
 #End Region
 
 End Module
+End Namespace

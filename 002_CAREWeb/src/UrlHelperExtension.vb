@@ -1,5 +1,6 @@
 Imports System.Web.Mvc
 
+Namespace Helpers
 ''' <summary>
 ''' These paths come from the current request's application path. The UrlHelper argument is not
 ''' used.
@@ -119,3 +120,4 @@ Public Module UrlHelperExtension
 #End Region
 
 End Module
+End Namespace

@@ -24,7 +24,7 @@ Partial Public Class CustomPropertiesValidator
     ''' Each call adds to Validations and does not clear it, so calling it twice duplicates the
     ''' rules.
     ''' </summary>
-    Public Sub GetCustomProperties(ByVal subObject As String, Optional ByVal includeDefaultValues As Boolean = False)
+    Public Function GetCustomProperties(Optional ByVal subObject As String = Nothing, Optional ByVal includeDefaultValues As Boolean = False) As CustomPropertiesValidator
         Me.SubObjectName = subObject
         With Me.CAREDataRepository
             Dim obj = .Entities.Objects.Where(Function(o) o.CARENETObjectName = Me.ObjectName).FirstOrDefault
@@ -78,7 +78,8 @@ Partial Public Class CustomPropertiesValidator
                 Next
             Next
         End With
-    End Sub
+        Return Me
+    End Function
     ''' <summary>
     ''' Returns the stored text as it is, or Nothing when no row matches. If there are duplicates,
     ''' the first row found wins.
