@@ -33,6 +33,8 @@ export PATH="$RUN/bin:$PATH"
 
 nohup fastcgi-mono-server4 /applications=/:"$SITE" /socket=tcp:127.0.0.1:"$FCGI_PORT" >"$RUN/fastcgi.log" 2>&1 &
 echo $! >"$RUN/fastcgi.pid"
+# Ready when it accepts connections.
+for _ in $(seq 120); do (exec 3<>"/dev/tcp/127.0.0.1/$FCGI_PORT") 2>/dev/null && break; sleep 0.5; done
 
 chmod 1777 "$RUN/nginx-temp"
 cat > "$RUN/nginx.conf" <<CONF

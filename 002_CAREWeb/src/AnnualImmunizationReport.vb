@@ -36,9 +36,6 @@ Partial Public Class AnnualImmunizationReport
     Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Label23 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents txtAgencyProviderCity As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblTotalPBE_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblTotalPME_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblTotalIEP_2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
 
     Private Sub AnnualImmunizationReport_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
 

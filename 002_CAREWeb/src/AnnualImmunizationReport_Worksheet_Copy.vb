@@ -11,8 +11,6 @@ Partial Public Class AnnualImmunizationReport_Worksheet_Copy
     ''' ReportStart sets the visibility of these two boxes, so neither can be dropped from the
     ''' layout.
     ''' </summary>
-    Private Property txtChildID As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtChildName As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Line264 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Line265 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Line266 As GrapeCity.ActiveReports.SectionReportModel.Line

@@ -3,9 +3,6 @@ Imports System.Drawing
 Partial Public Class AttendanceSheetReport_LandeVik
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property ProviderNameIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property shpGray As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property txtHasService As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line

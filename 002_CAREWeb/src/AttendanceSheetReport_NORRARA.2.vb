@@ -4,8 +4,6 @@ Imports System.IO
 Partial Public Class AttendanceSheetReport_NORRARA
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property ProviderIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
     Private WithEvents Label586 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label670 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Text671 As GrapeCity.ActiveReports.SectionReportModel.TextBox

@@ -7,13 +7,6 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
     ''' The six shapes below act as check boxes for the care options. FetchData fills them per
     ''' record.
     ''' </summary>
-    Private Property ProviderIDHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property chkVariable As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property chkPremiumRate As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property chkConcurrentCare As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property chkAbsenceCharge As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property chkMemo As GrapeCity.ActiveReports.SectionReportModel.Shape
-    Private Property chkFamilyFee As GrapeCity.ActiveReports.SectionReportModel.Shape
 
     Private WithEvents Line_22 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Line_23 As GrapeCity.ActiveReports.SectionReportModel.Line

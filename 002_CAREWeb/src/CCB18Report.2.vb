@@ -73,11 +73,6 @@ Partial Public Class CCB18Report
     ''' clause can bind to their events. They must hold controls before FetchData runs, or the
     ''' assignments below throw a NullReferenceException.
     ''' </summary>
-    Private Property lblDate As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblCounty As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblVersion As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblQuarter As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblYear As GrapeCity.ActiveReports.SectionReportModel.Label
 
     ''' <summary>
     ''' Runs on each FetchData event, so every fetch copies the caller's parameters into the header

@@ -7,15 +7,6 @@ Imports System.Data.SqlTypes
 Partial Public Class CertificateReport_Belvolin
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
-    Private Property chkOriginal As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkAmendment As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckExempt As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckSchoolSiteExempt As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckLicensedFDC As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckLicensedCCC As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckSchedVar As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckSetSched As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents txtNotes As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents CertificateHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
     Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter

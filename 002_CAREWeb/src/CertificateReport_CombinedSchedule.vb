@@ -32,49 +32,6 @@ Partial Public Class CertificateReport_CombinedSchedule
     Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
 
-    Private Property txtTotalHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtNoDetail As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property chkRateBook As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkDinner As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkSeverelyHandicapped As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkEvening As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkSaturday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkVariable As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property txtRateType As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStartTime As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStopTime As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtDailyHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtWeeklyHours As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtFTRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtPTRate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtFTCoPay As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtPTCoPay As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtProgramCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtScheduleDetailID As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property chkSunday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkMonday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkTuesday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkWednesday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkThursday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkFriday As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkWeekend As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkSpecialNeeds As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkExceptionalNeeds As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkBreakfast As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkLunch As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkSnack As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property txtRegistrationMaterials As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblPaidByAgency As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblPaidByParent As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property chkPaidByAgency As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chkPaidByParent As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property subText As GrapeCity.ActiveReports.SectionReportModel.SubReport
-    Private Property lblCertificate As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblAgreement As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property txtStopDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblStopDate As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblCertificateRedeemable As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblCertificateNontransferrable As GrapeCity.ActiveReports.SectionReportModel.Label
 
     Private Sub CertificateReport_CombinedSchedule_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
         ' These fields are filled in FetchData and must be registered here first, before any row

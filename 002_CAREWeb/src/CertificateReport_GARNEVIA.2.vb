@@ -5,7 +5,6 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 Partial Public Class CertificateReport_GARNEVIA
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property RMRFooter As GroupFooter
     Private WithEvents Label232 As Label
     Private WithEvents Label2 As Label
     Private WithEvents CertificateReport_TALREVAN_RMR As SubReport
@@ -24,7 +23,6 @@ Partial Public Class CertificateReport_GARNEVIA
     Private WithEvents txtProviderMailingAddress As TextBox
     Private WithEvents Line423 As Line
     Private WithEvents Line430 As Line
-    Private Property ProviderNOAReport_OtherRates As SubReport
     Private WithEvents Line12 As Line
     Private WithEvents Line14 As Line
     Private WithEvents Line3 As Line

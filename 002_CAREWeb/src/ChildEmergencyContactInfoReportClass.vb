@@ -3,9 +3,6 @@ Imports GrapeCity.ActiveReports
 Partial Public Class ChildEmergencyContactInfoReport
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property txtOtherReason As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property chckOther As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property chckHospital As GrapeCity.ActiveReports.SectionReportModel.CheckBox
 
     ''' <summary>
     ''' Adding these names here, before any records are read, makes EntryUserName and UpdateUserName

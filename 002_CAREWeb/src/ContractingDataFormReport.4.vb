@@ -1,7 +1,6 @@
 Partial Public Class ContractingDataFormReport
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property txtNow As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents CheckBox24 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox15 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox16 As GrapeCity.ActiveReports.SectionReportModel.CheckBox

@@ -906,17 +906,23 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
-    ''' The system option ProviderNOAFormat (8, Windows, has no name here).
+    ''' The system option ProviderNOAFormat: it picks the report (8, Windows, has no name here),
+    ''' and the NOA reports hide the rates at 0 and the schedules at 3.
     ''' </summary>
     Public Enum ProviderNOAReportFormat
+        Regular_NonLegacy = 0
         [Default] = 1
         Evvavik = 2
+        RateOnly = 3
         TALREVAN = 4
         MIVORIA = 5
         Placer = 6
         GARNOBEX = 7
-        Regular_NonLegacy = 9
-        RateOnly = 10
+    End Enum
+
+    Public Enum ENUM_NOA_FORMAT
+        SERVICE_AUTHORIZATION_ONLY = ProviderNOAReportFormat.Regular_NonLegacy
+        FIXED_FEES_ONLY = ProviderNOAReportFormat.RateOnly
     End Enum
 
     ''' <summary>

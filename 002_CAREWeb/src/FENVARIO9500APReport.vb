@@ -37,36 +37,6 @@ Partial Public Class FENVARIO9500APReport
     Private WithEvents Label196 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label197 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label198 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property txtStage2ServicesStatePrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2ServicesFederalPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2TransferFromStage1Prior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2NonTransferFromStage1Prior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentChildrenPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2ServicesStateCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2ServicesFederalCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2TransferFromStage1Current As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2NonTransferFromStage1Current As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentChildrenCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2ServicesStateCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2ServicesFederalCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2TransferFromStage1Cumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2NonTransferFromStage1Cumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage2PaymentChildrenCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesStatePrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesFederalPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentChildrenPrior As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesStateCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesFederalCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentChildrenCurrent As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesStateCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3ServicesFederalCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtStage3PaymentChildrenCumulative As GrapeCity.ActiveReports.SectionReportModel.TextBox
 
     ''' <summary>
     ''' FetchData writes to ReportMonthEnding, so the field has to be added here, before the first

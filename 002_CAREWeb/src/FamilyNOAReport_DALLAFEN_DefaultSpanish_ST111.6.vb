@@ -7,13 +7,6 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 Partial Public Class FamilyNOAReport_DALLAFEN_DefaultSpanish_ST111
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property Footer2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
-    Private Property ReportInfoPageCnt As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property ReportInfoPageNum As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property lblFront As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblBack_2 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblback_1 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblPageNum As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label35 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label311 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label36 As GrapeCity.ActiveReports.SectionReportModel.Label

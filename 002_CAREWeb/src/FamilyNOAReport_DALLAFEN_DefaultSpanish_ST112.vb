@@ -47,13 +47,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_DefaultSpanish_ST112
     Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents TextBox5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
-    Private Property ReportInfoPageCnt As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property ReportInfoPageNum As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property lblFront As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblBack_2 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblback_1 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblPageNum As GrapeCity.ActiveReports.SectionReportModel.Label
 
     Private Sub FamilyNOAReport_DALLAFEN_DefaultSpanish_ST112_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
 

@@ -7,7 +7,6 @@ Imports System.Drawing.Imaging
 Partial Public Class FamilyNOAReport_DALLAFEN_DefaultSpanish_ST115
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents txtLocalLegalAidCityStateZipCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents CheckBox10 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox12 As GrapeCity.ActiveReports.SectionReportModel.CheckBox

@@ -1,13 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_Default_ST113
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property Footer1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
-    Private Property ReportInfoPageCnt As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property ReportInfoPageNum As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
-    Private Property lblFront As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblBack_2 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblback_1 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblPageNum As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Line119 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST111
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents CheckBox11 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox12 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
 

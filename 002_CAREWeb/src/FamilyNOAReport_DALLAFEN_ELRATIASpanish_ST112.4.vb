@@ -3,8 +3,6 @@ Imports System.Data.SqlClient
 Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST112
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property Children As GrapeCity.ActiveReports.SectionReportModel.SubReport
-    Private Property ReportFooter1 As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
     Private WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Label158 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Line18 As GrapeCity.ActiveReports.SectionReportModel.Line

@@ -71,7 +71,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST114
     Private WithEvents CheckBox9 As CheckBox
     Private WithEvents CheckBox10 As CheckBox
 
-    Private Property GroupFooter1 As GroupFooter
 
 
     ''' <summary>

@@ -33,7 +33,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST115
     Private WithEvents CheckBox36 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox37 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
 
     ''' <summary>
     ''' These calculated fields must be registered here, before any FetchData runs, because

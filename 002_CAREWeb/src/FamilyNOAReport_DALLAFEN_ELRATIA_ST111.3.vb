@@ -2,7 +2,6 @@ Imports GrapeCity.ActiveReports
 Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST111
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents CheckBox15 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox18 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
     Private WithEvents CheckBox17 As GrapeCity.ActiveReports.SectionReportModel.CheckBox

@@ -6,7 +6,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST112
     ''' <summary>
     ''' The footer holds the closing section that is hidden when only the first page is wanted.
     ''' </summary>
-    Private Property ReportFooter1 As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
     Private WithEvents Line114 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Label120 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label121 As GrapeCity.ActiveReports.SectionReportModel.Label

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST113
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
 
     Private Sub FamilyNOAReport_DALLAFEN_ELRATIA_ST113_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST115
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Line142 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents txtHearingAddress1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents txtHearingAddress2 As GrapeCity.ActiveReports.SectionReportModel.TextBox

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST114
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents TextBox13 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox14 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox15 As GrapeCity.ActiveReports.SectionReportModel.TextBox

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST112
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property NOAFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Line6 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents Label24 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Line8 As GrapeCity.ActiveReports.SectionReportModel.Line

@@ -29,7 +29,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST112
     Private WithEvents TextBox9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents GroupCounterFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
-    Private Property NOAFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
 
     Private Sub Header1_Format(sender As Object, e As EventArgs) Handles NOAHeader.Format
 

@@ -3,7 +3,6 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST114
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents TextBox13 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox14 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox15 As GrapeCity.ActiveReports.SectionReportModel.TextBox

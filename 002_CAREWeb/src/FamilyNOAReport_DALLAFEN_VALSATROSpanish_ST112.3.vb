@@ -9,7 +9,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST112
     ''' <summary>
     ''' The footer section that ReportStart hides when only the first page is printed.
     ''' </summary>
-    Private Property NOAFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents TextBox10 As GrapeCity.ActiveReports.SectionReportModel.TextBox

@@ -1,7 +1,6 @@
 Partial Public Class FamilyNOAReport_DALLAFEN_VALSATRO_ST112
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property NOAFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Label149 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents TextBox51 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox52 As GrapeCity.ActiveReports.SectionReportModel.TextBox

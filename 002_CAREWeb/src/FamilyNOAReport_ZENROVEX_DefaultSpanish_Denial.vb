@@ -1,11 +1,6 @@
 Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish_Denial
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property GroupHeader5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property PrimaryHomePhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property AgencyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property CityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property AppealsContactPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents HearingAgencyZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents AppealsFax As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents AppealsEmail As GrapeCity.ActiveReports.SectionReportModel.TextBox

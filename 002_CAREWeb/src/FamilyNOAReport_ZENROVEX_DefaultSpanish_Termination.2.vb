@@ -3,11 +3,6 @@ Imports GrapeCity.ActiveReports.Document.Section
 Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish_Termination
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property PrimaryHomePhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property AgencyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property CityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property GroupHeader5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property AppealsContactPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label474 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label476 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label478 As GrapeCity.ActiveReports.SectionReportModel.Label

@@ -6,14 +6,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default_Recertification
     ''' <summary>
     ''' This is the section hidden when only the first page is requested.
     ''' </summary>
-    Private Property GroupHeader5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property PrimaryHomePhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property AgencyCityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property CityStateZip As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property GivenDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property MailedDate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property chckMail As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property AppealsContactPhone As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label470 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label471 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label472 As GrapeCity.ActiveReports.SectionReportModel.Label

@@ -54,17 +54,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANSpanish
     Private WithEvents SubReport1 As GrapeCity.ActiveReports.SectionReportModel.SubReport
     Private WithEvents rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection As GrapeCity.ActiveReports.SectionReportModel.SubReport
 
-    Private Property Header4_25 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property Header5_5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property Header6 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property Header6_5 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private Property txtOtherDistributionDesc As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtNOADate As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtPScDay As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtPVacDay As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblFamilyFee As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblPTDaily As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblFTDaily As GrapeCity.ActiveReports.SectionReportModel.Label
 
     Private Sub FamilyNOAReport_ZENROVEX_TALREVANSpanish_DataInitialize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
         ' CityStateZip is not in the data source. It must be added here, before FetchData, because

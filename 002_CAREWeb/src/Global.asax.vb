@@ -26,7 +26,7 @@ Public Class MvcApplication
         routes.MapRoute( _
             "StandardRoute", _
             "{controller}/{action}/{id}", _
-            New With {.controller = "authentication", .action = "login", .id = "0"}, _
+            New With {.controller = "Authentication", .action = "Login", .id = "0"}, _
             New With {.Auth = New AuthenticationRouteConstraint()}
         )
 

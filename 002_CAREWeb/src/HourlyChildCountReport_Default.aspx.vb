@@ -4,8 +4,6 @@ Option Explicit On
 Partial Public Class HourlyChildCountReport_Default
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property ClassroomIDFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
-    Private Property lblChildName As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label368 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label369 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Label370 As GrapeCity.ActiveReports.SectionReportModel.Label

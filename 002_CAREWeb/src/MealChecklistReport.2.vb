@@ -7,8 +7,6 @@ Partial Public Class MealChecklistReport
 #Region "Declarations"
 #End Region
 
-    Private Property txtFoodProgramElegibilityStatus As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property MealChecklistReport_Header As GrapeCity.ActiveReports.SectionReportModel.SubReport
     Private WithEvents TextBox48 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox49 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents TextBox50 As GrapeCity.ActiveReports.SectionReportModel.TextBox

@@ -3,12 +3,6 @@ Imports System.IO
 Partial Public Class ProviderNOAReport_Placer
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property txtRegRateType As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVacRateType As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property lblRegularRates As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property lblVacationRates As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private Property txtRegularWeekDay As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVacationWeekDay As GrapeCity.ActiveReports.SectionReportModel.TextBox
 
 
 

@@ -4,9 +4,6 @@ Imports System.IO
 Partial Public Class ProviderPaymentRequestReport_TALREVAN
     Inherits GrapeCity.ActiveReports.SectionReport
 
-    Private Property txtLogoFile As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTimeSheetID As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtBarcode As GrapeCity.ActiveReports.SectionReportModel.Barcode
     Private WithEvents LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
     Private WithEvents txtBeginningOfCollation As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents txtEndOfCollation As GrapeCity.ActiveReports.SectionReportModel.TextBox

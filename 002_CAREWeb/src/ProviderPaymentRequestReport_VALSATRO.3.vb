@@ -39,9 +39,6 @@ Partial Public Class ProviderPaymentRequestReport_VALSATRO
     Private WithEvents txtProgramDisplayCode As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents CheckBox2 As GrapeCity.ActiveReports.SectionReportModel.CheckBox
-    Private Property txtLogoFile As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTimeSheetID As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtBarcode As GrapeCity.ActiveReports.SectionReportModel.Barcode
 
     ''' <summary>
     ''' Runs once per record and overwrites the field values before the controls bind to them.

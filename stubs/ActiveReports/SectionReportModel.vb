@@ -478,19 +478,13 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property PromptUser As Boolean
     End Class
 
+    ' Enumerates as Parameter: the reports pass an enumerated parameter's Key to SqlParameter's constructor.
     Public Class Parameters
-        Inherits CollectionBase
+        Inherits System.Collections.ObjectModel.Collection(Of Parameter)
 
-        Public Sub Add(parameter As Parameter)
-            List.Add(parameter)
-        End Sub
-
-        Default Public ReadOnly Property Item(key As String) As Parameter
+        Default Public Overloads ReadOnly Property Item(key As String) As Parameter
             Get
-                For Each p As Parameter In List
-                    If String.Equals(p.Key, key, StringComparison.OrdinalIgnoreCase) Then Return p
-                Next
-                Return Nothing
+                Return Me.FirstOrDefault(Function(p) String.Equals(p.Key, key, StringComparison.OrdinalIgnoreCase))
             End Get
         End Property
     End Class

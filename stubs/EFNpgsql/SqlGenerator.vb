@@ -97,9 +97,14 @@ Friend NotInheritable Class SqlGenerator
         Next
         Select Case tree.CommandTreeKind
             Case DbCommandTreeKind.Query
+                ' EF reads the result by position: the columns are always listed, in the order of the row type.
                 Dim r = g.Relation(DirectCast(tree, DbQueryCommandTree).Query)
-                If r.Sel IsNot Nothing Then Materialize(r)
-                cmd.CommandText = If(r.Sel IsNot Nothing, r.Sel.Text(), "SELECT * FROM " & r.Table)
+                If r.Sel Is Nothing OrElse r.Sel.Columns Is Nothing Then
+                    Dim s = g.Over(r, "Result", Function(x) True)
+                    Project(s, s.Rows)
+                    r = New Rel With {.Sel = s}
+                End If
+                cmd.CommandText = r.Sel.Text()
             Case DbCommandTreeKind.Insert, DbCommandTreeKind.Update, DbCommandTreeKind.Delete
                 cmd.CommandText = g.Modification(DirectCast(tree, DbModificationCommandTree))
             Case DbCommandTreeKind.Function

@@ -671,9 +671,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, ChildRepository)
-                children = New List(Of SearchChildResult)
+                children = New List(Of SearchChildResult)().AsQueryable()
             Catch ex As Exception
-                children = New List(Of SearchChildResult)
+                children = New List(Of SearchChildResult)().AsQueryable()
             End Try
 
             Return New PaginatedList(Of SearchChildResult)(children.AsQueryable(), "ChildSearchResults", Page, pageSize, 9, "Home", "DashboardPage", New With {.page = -1, .RecordType = Session("DashboardRecordType")}, True, 0)
@@ -731,9 +731,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, FamilyRepository)
-                families = New List(Of SearchFamilyResultNew)
+                families = New List(Of SearchFamilyResultNew)().AsQueryable()
             Catch ex As Exception
-                families = New List(Of SearchFamilyResultNew)
+                families = New List(Of SearchFamilyResultNew)().AsQueryable()
             End Try
 
             Return New PaginatedList(Of SearchFamilyResultNew)(families.AsQueryable(), "FamilySearchResults", Page, pageSize, 9, "Home", "DashboardPage", New With {.page = -1, .RecordType = Session("DashboardRecordType")}, True, NumberOfRows)
@@ -786,9 +786,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, FamilyRepository)
-                families = New List(Of SearchFamilyResult)
+                families = New List(Of SearchFamilyResult)().AsQueryable()
             Catch ex As Exception
-                families = New List(Of SearchFamilyResult)
+                families = New List(Of SearchFamilyResult)().AsQueryable()
             End Try
 
             Return New PaginatedList(Of SearchFamilyResult)(families.AsQueryable(), "FamilySearchResults", Page, pageSize, 9, "Home", "DashboardPage", New With {.page = -1, .RecordType = Session("DashboardRecordType")}, True, 0)
@@ -845,9 +845,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, ProviderRepository)
-                providers = New List(Of SearchProviderResult)
+                providers = New List(Of SearchProviderResult)().AsQueryable()
             Catch ex As Exception
-                providers = New List(Of SearchProviderResult)
+                providers = New List(Of SearchProviderResult)().AsQueryable()
             End Try
 
             Return New PaginatedList(Of SearchProviderResult)(providers.AsQueryable(), "ProviderSearchResults", Page, pageSize, 9, "Home", "DashboardPage", New With {.page = -1, .RecordType = Session("DashboardRecordType")}, True, 0)
