@@ -93,6 +93,5 @@ Partial Public Class CD9400Report
     ''' </summary>
     Public Doc As GrapeCity.ActiveReports.Document.SectionDocument
 
-    Private counter As Integer
 
 End Class

@@ -478,7 +478,9 @@ Namespace GrapeCity.ActiveReports
                     runner.Run()
                     For Each pg In sr.Report.Document.Pages
                         For Each it In pg.Items
-                            items.Add(it.Moved(c.Left, c.Top))
+                            Dim moved = it.Moved(c.Left, c.Top)
+                            moved.GroupKey = -1
+                            items.Add(moved)
                         Next
                     Next
                     grow = Math.Max(0, runner.ContentHeight - c.Height)
@@ -525,9 +527,9 @@ Namespace GrapeCity.ActiveReports
                 Function(m)
                     Dim f = If(m.Groups(2).Success, m.Groups(2).Value, Nothing)
                     Select Case m.Groups(1).Value.ToLowerInvariant()
-                        Case "pagenumber" : Return number.ToString(f)
-                        Case "pagecount" : Return count.ToString(f)
-                        Case "rundatetime" : Return RunTime.ToString(f)
+                        Case "pagenumber" : Return ReportText.Format(number, f, Nothing)
+                        Case "pagecount" : Return ReportText.Format(count, f, Nothing)
+                        Case "rundatetime" : Return ReportText.Format(RunTime, f, Nothing)
                     End Select
                     Return m.Value
                 End Function)

@@ -21,7 +21,13 @@ Namespace GrapeCity.ActiveReports
                     value = t
                 End If
             End If
-            If TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(If(String.IsNullOrEmpty(fmt), Nothing, fmt), c)
+            If TypeOf value Is IFormattable Then
+                Try
+                    Return DirectCast(value, IFormattable).ToString(If(String.IsNullOrEmpty(fmt), Nothing, fmt), c)
+                Catch ex As FormatException
+                    ' A format the value's type does not take leaves the value as it is.
+                End Try
+            End If
             Return value.ToString()
         End Function
 
