@@ -94,15 +94,12 @@ End Namespace
 
 Namespace GrapeCity.ActiveReports.Controls
 
+    ' Shapes are drawn with square corners, so the radius is not kept.
     Public Structure CornersRadius
-        Friend ReadOnly All As Single?
-
         Public Sub New(all As Single)
-            Me.All = all
         End Sub
 
         Public Sub New(all As Single?, topLeft As Single?, topRight As Single?, bottomLeft As Single?, bottomRight As Single?)
-            Me.All = all
         End Sub
 
         Public Shared Widening Operator CType(value As Single) As CornersRadius

@@ -499,7 +499,7 @@ Namespace GrapeCity.ActiveReports
             Return New PageItem() With {.Kind = ItemKind.Line, .X = x1, .Y = y1, .X2 = x2, .Y2 = y2}
         End Function
 
-        ' Lines of text for a control; one that can grow takes all its lines, else those that fit.
+        ' Lines of text for a control; one that can grow takes all the lines it needs.
         Private Shared Function AddText(items As List(Of PageItem), c As ARControl, text As String, style As String,
                                         canGrow As Boolean, ByRef grow As Single) As List(Of PageItem)
             Dim added As New List(Of PageItem)
@@ -510,8 +510,9 @@ Namespace GrapeCity.ActiveReports
             If canGrow Then
                 grow = Math.Max(0, lines.Count * lh - c.Height)
             Else
+                ' No text is lost: what does not fit goes on at the end of the last line.
                 Dim fit = Math.Max(1, CInt(Math.Floor((c.Height + 0.02F) / lh)))
-                If lines.Count > fit Then lines = lines.Take(fit).ToList()
+                If lines.Count > fit Then lines = lines.Take(fit - 1).Concat({String.Join(" ", lines.Skip(fit - 1))}).ToList()
             End If
             For i = 0 To lines.Count - 1
                 added.Add(New PageItem() With {.Kind = ItemKind.Text, .Text = lines(i), .X = c.Left, .Y = c.Top + i * lh, .W = c.Width, .H = lh,
