@@ -95,7 +95,7 @@ Partial Public Class AttendanceSheetReport_IxroTo_CenterBased
         attendanceSheetTextSubreport = New AttendanceSheetReport_Text
 
         'Create DataSource for Text Items.
-        attendanceSheetTextSubreport.DataSource = (New CAREData.DatabaseUtilities).ExecuteProcedureReturnDataSet("srptTimeSheet_Text", New List(Of SqlClient.SqlParameter).ToArray)
+        attendanceSheetTextSubreport.DataSource = (New CAREData.DatabaseUtilities).ExecuteProcedureReturnDataSet("srptTimeSheet_Text", New List(Of SqlClient.SqlParameter)().ToArray)
 
         ' This must match the table name in the returned DataSet.
         attendanceSheetTextSubreport.DataMember = "TableName"

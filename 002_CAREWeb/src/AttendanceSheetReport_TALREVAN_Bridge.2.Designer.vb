@@ -7,7 +7,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_Bridge
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Dim OleDBDataSource1 As New GrapeCity.ActiveReports.Data.OleDBDataSource()
-        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CAREWeb.AttendanceSheetReport_TALREVAN_Bridge))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(AttendanceSheetReport_TALREVAN_Bridge))
         Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
         Me.shadingBox = New GrapeCity.ActiveReports.SectionReportModel.Shape()
         Me.txtDayOfMonth = New GrapeCity.ActiveReports.SectionReportModel.TextBox()

@@ -41,7 +41,7 @@ Partial Public Class CertificateFamilyReport_DradaBex
         ' Memo text is always fetched as not an amendment.
         params.Add(New SqlParameter("@criAmendment", False))
         ' A new subreport and a new query run on every footer format.
-        subText.Report = New CAREWeb.CertificateReport_Text With {
+        subText.Report = New CertificateReport_Text With {
             .DataSource = (New DatabaseUtilities).ExecuteProcedureReturnDataSet("srptCertificate_Text", params.ToArray),
             .DataMember = "TableName"
         }

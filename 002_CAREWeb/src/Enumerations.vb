@@ -500,6 +500,14 @@ Public Module Enumerations
     End Enum
 
     ''' <summary>
+    ''' The CW 115 report's Initial or Revised box (_InitialRevised).
+    ''' </summary>
+    Public Enum DocInitialRevised
+        Initial = 1
+        Revised = 2
+    End Enum
+
+    ''' <summary>
     ''' The proc's family status filter: 0 terminated, 1 active, 2 both.
     ''' </summary>
     Public Enum FamilyMonthlyBillingFilter

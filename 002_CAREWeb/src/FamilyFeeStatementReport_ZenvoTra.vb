@@ -1228,7 +1228,7 @@ Public Class FamilyFeeStatementReport_ZenvoTra
 		For Each p In Me.Parameters
 			' Only keys starting with "_" are copied, and an empty value is stored as DBNull.
 			If Left(p.Key, 1) = "_" Then
-				addParams.Add(New SqlClient.SqlParameter(p.Key, Utilities.DefaultIfEmpty(Utilities.FixDataType(p.Value, p.Type), DBNull.Value)))
+				addParams.Add(New SqlClient.SqlParameter(CStr(p.Key), Utilities.DefaultIfEmpty(Utilities.FixDataType(p.Value, p.Type), DBNull.Value)))
 			End If
 		Next
 	End Sub

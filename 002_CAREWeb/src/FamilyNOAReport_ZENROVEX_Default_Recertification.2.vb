@@ -157,7 +157,7 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default_Recertification
         SubNOAChildrenScheduleSpanish_Params.Add(New System.Data.SqlClient.SqlParameter("@criNOAID", Parameters("@criNOAID").Value))
         ' The schedule subreport is built once per run, not per record. DataMember must name a
         ' table in the DataSet the procedure returns, or the subreport has no rows.
-        SubNOAChildrenScheduleSpanish.Report = New CAREWeb.FamilyNOAReport_ZENROVEX_Default_ChildrenSchedule With
+        SubNOAChildrenScheduleSpanish.Report = New FamilyNOAReport_ZENROVEX_Default_ChildrenSchedule With
                  {
                     .DataSource = (New CAREData.DatabaseUtilities).ExecuteProcedureReturnDataSet("srptFamilyNOA_ChildSchedule", SubNOAChildrenScheduleSpanish_Params.ToArray), ' Database SubReport
         .DataMember = "TableName"

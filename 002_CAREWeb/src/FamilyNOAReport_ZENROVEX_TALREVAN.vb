@@ -110,7 +110,7 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
         Me.SubChildrenSchedule.Report = New FamilyNOAReport_ZENROVEX_Default_ChildrenSchedule
         ' Only the schedule query passes an explicit timeout. The projection query relies on the
         ' helper's default.
-        Me.SubChildrenSchedule.Report.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptFamilyNOA_ChildSchedule", sqlParameters:=sqlParam.ToArray, TimeOut:=5600)
+        Me.SubChildrenSchedule.Report.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptFamilyNOA_ChildSchedule", 5600, sqlParam.ToArray)
         ' DataMember must match the table name in the DataSet the procedure returns, or the
         ' subreport binds to no rows.
         Me.SubChildrenSchedule.Report.DataMember = "TableName"
@@ -119,7 +119,7 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
         ' subreport is hidden.
         If Me.Parameters("_ShowFamilyFeeProjection").Value = 1 Then
             Me.rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection.Report = New FamilyNOAReport_FeeProjection
-            Me.rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection.Report.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptFamilyNOA_FamilyFeeProjection", sqlParameters:=sqlParam.ToArray)
+            Me.rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection.Report.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptFamilyNOA_FamilyFeeProjection", sqlParam.ToArray)
             Me.rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection.Report.DataMember = "TableName"
             Me.rptFamilyNOAReport_ZENROVEX_FamilyFeeProjection.Visible = True
         Else

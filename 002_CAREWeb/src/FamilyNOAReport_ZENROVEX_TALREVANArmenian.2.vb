@@ -111,7 +111,7 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANArmenian
 
         'CHANGE FOR CAREWEB (1)
 
-        SubChildrenSchedule.Report = New FamilyNOAReport_ZENROVEX_TALREVANArmenian_ChildrenSchedule
+        SubChildrenSchedule.Report = New FamilyNOAReport_ZENROVEX_Default_ChildrenSchedule
         Dim db As New CAREData.DatabaseUtilities
         Dim ds1 As New DataSet
         ' The schedule is fetched once at report start, not once per record. Every record shares

@@ -17,7 +17,7 @@ Public Class IndependentContractorReport
         For Each Par In Me.Parameters
             ' Only parameters keyed with "@" go to the procedure; "ReportDate" stays report-only.
             If Left(Par.Key, 1) = "@" Then
-                params.Add(New SqlParameter(Par.Key, DefaultIfEmpty(FixDataType(Par.Value, Par.Type), DBNull.Value)))
+                params.Add(New SqlParameter(CStr(Par.Key), DefaultIfEmpty(FixDataType(Par.Value, Par.Type), DBNull.Value)))
             End If
         Next
         ' The procedure runs and a new sub-report is built each time Detail1 formats, once per

@@ -128,12 +128,12 @@ Partial Public Class MELRATIA9600Report
             ' starting with "_" go to addParams, which only the employment/school subreports and
             ' the effective-date switch see. Any other key is dropped.
             If prm.Key = "@criFamilyID" Or prm.Key = "@criEffectiveDate" Or prm.Key = "@criPrintBlank" Then
-                params.Add(New SqlClient.SqlParameter(prm.Key, Utilities.DefaultIfEmpty(Utilities.FixDataType(prm.Value, prm.Type))))
+                params.Add(New SqlClient.SqlParameter(prm.Key, Utilities.DefaultIfEmpty(Utilities.FixDataType(prm.Value, prm.Type), DBNull.Value)))
             ElseIf prm.Key = "@criPrintBlank" Then
                 params.Add(New SqlClient.SqlParameter("@criPrintBlank", Parameters("_PrintBasicInfoOnly").Value))
                 'Any parameters added from the CR processing should not get added here
             ElseIf Left(prm.Key, 1) = "_" Then
-                addParams.Add(New SqlClient.SqlParameter(prm.Key, Utilities.DefaultIfEmpty(Utilities.FixDataType(prm.Value, prm.Type))))
+                addParams.Add(New SqlClient.SqlParameter(prm.Key, Utilities.DefaultIfEmpty(Utilities.FixDataType(prm.Value, prm.Type), DBNull.Value)))
             End If
         Next
 

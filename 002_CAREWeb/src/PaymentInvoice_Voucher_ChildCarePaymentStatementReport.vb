@@ -32,7 +32,7 @@ Partial Public Class PaymentInvoice_Voucher_ChildCarePaymentStatementReport
     Private Sub PaymentInvoice_Voucher_ChildCarePaymentStatementReport_ReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         Me.Document.Printer.PrinterName = ""
 
-        Dim dsLogoImage As DataSet = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptAgencyLogo", Nothing)
+        Dim dsLogoImage As DataSet = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptAgencyLogo")
         If dsLogoImage.Tables(0).Rows.Count > 0 Then
             ' The first column of the first row holds the logo bytes; with no rows imageByte stays
             ' Nothing and no logo is drawn.

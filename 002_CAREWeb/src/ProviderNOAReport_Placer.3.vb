@@ -68,7 +68,7 @@ Partial Public Class ProviderNOAReport_Placer
         parms.Add(New SqlClient.SqlParameter("@criCertificateID", Me.Parameters("@criCertificateID").Value))
         Dim ds = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptProviderNOA_subOtherRates", parms.ToArray())
         ' bind
-        Me.rptProviderNOA_subOtherRates.Report = New CAREWeb.ProviderNOAReport_OtherRates() With {.DataSource = ds, .DataMember = ds.Tables(0).TableName}
+        Me.rptProviderNOA_subOtherRates.Report = New ProviderNOAReport_OtherRates() With {.DataSource = ds, .DataMember = ds.Tables(0).TableName}
         ' The subreport is bound even when it has no rows. Only hiding GroupFooter1 keeps the
         ' empty other-rates section off the page. This assumes the procedure always returns at
         ' least one table, or Tables(0) fails.

@@ -171,7 +171,7 @@ Public Class SSAMonthlyChildCareReport
 
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(CAREWeb.SSAMonthlyChildCareReport))
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(SSAMonthlyChildCareReport))
         Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
         Me.lblTitle = New GrapeCity.ActiveReports.SectionReportModel.Label
         Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
