@@ -1,0 +1,9 @@
+Partial Class CDD801BReport
+    ' The designer's first part, which creates the controls that the parts below place, is not in the project.
+    Private Sub InitializeComponent()
+        DesignerLayout.CreateDeclaredControls(Me)
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+    End Sub
+End Class
