@@ -31,7 +31,8 @@ INSERT INTO "tblSystemSetup" ("Field", "Value") VALUES
 
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue") VALUES
     (1, 'ApplicationTitle', 'CARE'), (2, 'EnableStrongPasswords', 'False'), (3, 'SaveDataNotification', '0'),
-    (4, 'PasswordExpirationDays', '0'), (5, 'ProjectionStart', '07/01/2026'), (6, 'ProjectionStop', '06/30/2027');
+    (4, 'PasswordExpirationDays', '0'), (5, 'ProjectionStart', '07/01/2026'), (6, 'ProjectionStop', '06/30/2027'),
+    (7, 'RequireReviewDate', '0'), (8, 'OverridePacketDueDate', 'False');
 
 INSERT INTO "tlkpUserPreferenceCategory" ("UserPreferenceCategoryID", "UserPreferenceCategoryName") VALUES
     (1, 'Dashboard_Family_Search_Options'), (2, 'Dashboard_Child_Search_Options'), (3, 'Dashboard_Provider_Search_Options'),
@@ -415,7 +416,8 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
     (372, 'VoucherHistoryReport', 'Voucher History', 2, 'VoucherHistoryReport'),
     (373, 'VoucherHistory_PrintChecksForm', 'VoucherHistory_PrintChecksForm', 1, 'VoucherHistory_PrintChecksForm'),
     (374, 'YTDAccrualReport', 'YTD Accruals', 2, 'YTDAccrualReport'),
-    (375, 'providerEnrollmentCountReport', 'Provider Enrollment Count', 2, 'providerEnrollmentCountReport');
+    (375, 'providerEnrollmentCountReport', 'Provider Enrollment Count', 2, 'providerEnrollmentCountReport'),
+    (376, 'SMSUtilityForm', 'SMSUtilityForm', 1, 'SMSUtilityForm');
 
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";

@@ -7,9 +7,9 @@
     <% If ViewData("ExpirationDate") IsNot Nothing Then %>
     <div class="license">
         <% If ViewData("LicExpired") Then %>
-        <p>The software license expired on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact NordaDex, Inc. to obtain a new license.</p>
+        <p>The software license expired on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact the vendor to obtain a new license.</p>
         <% ElseIf ViewData("DaysFromLicExpiration") <= 31 Then %>
-        <p>The software license will expire in <%= Html.Encode(ViewData("DaysFromLicExpiration")) %> day(s), on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact NordaDex, Inc. to obtain a new license.</p>
+        <p>The software license will expire in <%= Html.Encode(ViewData("DaysFromLicExpiration")) %> day(s), on <%= Html.Encode(ViewData("ExpirationDate")) %>. Please contact the vendor to obtain a new license.</p>
         <% End If %>
         <% If ViewData("CurrentActiveUsers") > ViewData("MaxActiveUsers") Then %>
         <p>The license allows <%= Html.Encode(ViewData("MaxActiveUsers")) %> active user(s); <%= Html.Encode(ViewData("CurrentActiveUsers")) %> are signed in.</p>
