@@ -1,18 +1,21 @@
 #!/usr/bin/env bash
 # Starts CARE (README "Start"): builds the site, starts PostgreSQL (tools/db.sh), lays out site/,
 # starts fastcgi-mono-server4 and nginx on 127.0.0.1 and prints the address. tools/stop.sh stops them.
-# Settings: CARE_PORT (nginx, default 8080), CARE_FCGI_PORT (default CARE_PORT+1), CARE_PGPORT (default 5433).
+# Settings: CARE_PORT (nginx, default 8080), CARE_FCGI_PORT (default CARE_PORT+1), CARE_PGPORT (default 5433),
+# CARE_SMS_PORT (the SMS gateway stand-in, default CARE_PORT+2).
 set -euo pipefail
 cd "$(dirname "$0")/.."
 ROOT=$PWD
 PORT=${CARE_PORT:-8080}
 FCGI_PORT=${CARE_FCGI_PORT:-$((PORT + 1))}
+SMS_PORT=${CARE_SMS_PORT:-$((PORT + 2))}
 RUN=$ROOT/.run
 SITE=$ROOT/site
 export MONO_IOMAP=all
 
 bash tools/stop.sh >/dev/null
 dotnet build 002_CAREWeb/src/CAREWeb.vbproj -nologo -v q -clp:ErrorsOnly
+dotnet build stubs/SMSGateway/SMSGateway.vbproj -nologo -v q -clp:ErrorsOnly
 bash tools/db.sh
 
 # The site folder: configuration and views from 002_CAREWeb/site, bin/ from the build output.
@@ -21,6 +24,11 @@ mkdir -p "$SITE/bin" "$RUN/bin" "$RUN/nginx-temp"
 cp -r 002_CAREWeb/site/. "$SITE/"
 cp 002_CAREWeb/src/bin/Debug/net48/*.dll "$SITE/bin/"
 sed -i "s/Port=5433;/Port=${CARE_PGPORT:-5433};/" "$SITE/Web.config"
+sed -i "s#key=\"SMSLiveReportBaseAddress\" value=\"[^\"]*\"#key=\"SMSLiveReportBaseAddress\" value=\"http://127.0.0.1:$SMS_PORT/\"#" "$SITE/Web.config"
+
+# The SMS gateway stand-in (stubs/SMSGateway) that the SMS screen posts to.
+nohup mono stubs/SMSGateway/bin/Debug/net48/SMSGateway.exe "http://127.0.0.1:$SMS_PORT/" >"$RUN/smsgateway.log" 2>&1 &
+echo $! >"$RUN/smsgateway.pid"
 
 # Mono compiles the VB views with "vbnc": this one runs the .NET SDK's Roslyn VB compiler.
 SDK=$(dotnet --list-sdks | tail -n 1 | sed -E 's/^([^ ]+) \[(.*)\]$/\2\/\1/')

@@ -1,8 +1,8 @@
 #!/usr/bin/env bash
-# Stops what tools/start.sh started: nginx and fastcgi-mono-server4, by the process ids it recorded.
+# Stops what tools/start.sh started: nginx, fastcgi-mono-server4 and the SMS gateway stand-in, by the process ids it recorded.
 # PostgreSQL keeps running (tools/db.sh starts it; pg_ctl -D .run/pg stop ends it).
 cd "$(dirname "$0")/.."
-for name in nginx fastcgi; do
+for name in nginx fastcgi smsgateway; do
   pidfile=.run/$name.pid
   if [ -s "$pidfile" ]; then
     pid=$(cat "$pidfile")

@@ -137,11 +137,11 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
             Try
                 Dim _CAREContextInfo As System.Data.Common.DbCommand = _CAREDbConnection.CreateCommand()
 
-                _CAREContextInfo.CommandText = "spSetUserContextInfo"
-                _CAREContextInfo.CommandType = CommandType.StoredProcedure
+                _CAREContextInfo.CommandText = "SELECT * FROM ""spSetUserContextInfo""(""criUserID"" => @criUserID)"
+                _CAREContextInfo.CommandType = CommandType.Text
 
-                'Provide the CommandText and the Parameters to execute as a stored procedure
-                _CAREContextInfo.Parameters.Add(New SqlClient.SqlParameter("@criUserID", CAREDataRepository.UserID))
+                'Provide the CommandText and the Parameters to execute as a PostgreSQL function
+                _CAREContextInfo.Parameters.Add(New Npgsql.NpgsqlParameter("criUserID", CAREDataRepository.UserID))
 
                 ' Opening the entity connection also opens the store connection the command was
                 ' created on. The command needs it open, and keeping it open lets SaveChanges

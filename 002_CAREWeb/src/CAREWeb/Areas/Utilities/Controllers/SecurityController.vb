@@ -327,9 +327,9 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
             Try
                 Dim command As DbCommand = connection.CreateCommand()
-                command.CommandText = "spSetUserContextInfo"
-                command.CommandType = CommandType.StoredProcedure
-                command.Parameters.Add(New SqlParameter("@criUserID", CAREDataRepository.UserID))
+                command.CommandText = "SELECT * FROM ""spSetUserContextInfo""(""criUserID"" => @criUserID)"
+                command.CommandType = CommandType.Text
+                command.Parameters.Add(New Npgsql.NpgsqlParameter("criUserID", CAREDataRepository.UserID))
                 entityConnection.Open()
                 command.ExecuteNonQuery()
                 CAREDataRepository.Entities.SaveChanges()

@@ -1,0 +1,5 @@
+<%@ Page Title="Icon reference" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Icon reference</h2>
+    <p><%= Html.ActionLink("Documentation", "Index") %></p>
+</asp:Content>

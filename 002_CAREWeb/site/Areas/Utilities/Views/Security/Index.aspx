@@ -1,0 +1,24 @@
+<%@ Page Title="Security" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Security</h2>
+    <h3>License</h3>
+    <form method="post" action="<%= Url.Action("UpdateLicense") %>">
+        <label for="LicenseNo">License number</label> <%= Html.TextBox("LicenseNo", ViewData("LicenseNo")) %>
+        <input type="submit" value="Update License" />
+        <p>Expires: <span id="ExpirationDate"><%= Html.Encode(ViewData("ExpirationDate")) %></span> |
+           Maximum active users: <span id="MaxActiveUsers"><%= Html.Encode(ViewData("MaxActiveUsers")) %></span> |
+           Current active users: <span id="CurrentActiveUsers"><%= Html.Encode(ViewData("CurrentActiveUsers")) %></span></p>
+    </form>
+    <h3>Groups</h3>
+    <form method="get" action="<%= Url.Action("Permissions") %>">
+        <select name="groupName">
+        <% For Each g As CAREData.Group In ViewData("Groups") %>
+            <option value="<%= Html.AttributeEncode(g.Name) %>"<%= If(g.Name = ViewData("Group"), " selected=""selected""", "") %>><%= Html.Encode(g.Name) %></option>
+        <% Next %>
+        </select>
+        <input type="submit" value="Show rights" />
+    </form>
+    <p><%= Html.ActionLink("New group", "NewGroup", "Group") %> | <%= Html.ActionLink("Copy group rights", "CopyGroupRights", "Group") %> |
+       <%= Html.ActionLink("Users", "Index", "User") %> | <%= Html.ActionLink("Group right criteria", "GroupRightCriteria") %></p>
+    <% Html.RenderPartial("GroupPermissions") %>
+</asp:Content>

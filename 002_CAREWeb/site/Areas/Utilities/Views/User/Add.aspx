@@ -1,0 +1,10 @@
+<%@ Page Title="Add user" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.User)" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Add user</h2>
+    <form method="post" action="<%= Url.Action("Create") %>">
+        <% Html.RenderPartial("_UserFields", Model) %>
+        <p><label for="Password">Password</label> <%= Html.Password("Password") %>
+           <% If ViewData("RequireStrongPswd") Then %>(a strong password is required)<% End If %></p>
+        <input type="submit" value="Add" />
+    </form>
+</asp:Content>

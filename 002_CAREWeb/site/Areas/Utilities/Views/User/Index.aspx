@@ -1,0 +1,6 @@
+<%@ Page Title="Users" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Users</h2>
+    <p><%= Html.ActionLink("Add user", "Add") %></p>
+    <% Html.RenderPartial("_Search") %>
+</asp:Content>
