@@ -34,21 +34,17 @@ Module Gateway
             Dim reports As New List(Of Tuple(Of String, JObject))
             For Each message As JObject In body("messages")
                 For Each destination As JObject In message("destinations")
-                    Dim kept As New JObject From {
-                        {"to", destination("to")},
-                        {"status", Status(1, "PENDING", "PENDING_ACCEPTED", "Message sent to next instance")},
-                        {"messageId", Guid.NewGuid().ToString("N")},
-                        {"from", message("from")},
-                        {"text", message("text")},
-                        {"sentAt", DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss")}}
+                    Dim entry = Obj("to", destination("to"), "status", Status(1, "PENDING", "PENDING_ACCEPTED", "Message sent to next instance"),
+                                    "messageId", Guid.NewGuid().ToString("N"), "from", message("from"), "text", message("text"),
+                                    "sentAt", DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss"))
                     SyncLock Kept
-                        Kept.Add(kept)
+                        Kept.Add(entry)
                     End SyncLock
-                    answered.Add(New JObject From {{"to", kept("to")}, {"status", kept("status")}, {"messageId", kept("messageId")}})
-                    If message("notifyUrl") IsNot Nothing Then reports.Add(Tuple.Create(message("notifyUrl").ToString(), kept))
+                    answered.Add(Obj("to", entry("to"), "status", entry("status"), "messageId", entry("messageId")))
+                    If message("notifyUrl") IsNot Nothing Then reports.Add(Tuple.Create(message("notifyUrl").ToString(), entry))
                 Next
             Next
-            reply = New JObject From {{"bulkId", Guid.NewGuid().ToString("N")}, {"messages", answered}}
+            reply = Obj("bulkId", Guid.NewGuid().ToString("N"), "messages", answered)
             Task.Run(Function() Report(reports))
         Else
             SyncLock Kept
@@ -66,16 +62,15 @@ Module Gateway
     Private Async Function Report(reports As List(Of Tuple(Of String, JObject))) As Task
         Await Task.Delay(500)
         For Each r In reports
-            Dim kept As JObject = r.Item2
+            Dim entry As JObject = r.Item2
             SyncLock Kept
-                kept("status") = Status(3, "DELIVERED", "DELIVERED_TO_HANDSET", "Message delivered to handset")
+                entry("status") = Status(3, "DELIVERED", "DELIVERED_TO_HANDSET", "Message delivered to handset")
             End SyncLock
-            Dim result As New JObject From {
-                {"messageId", kept("messageId")}, {"to", kept("to")}, {"sentAt", kept("sentAt")},
-                {"doneAt", DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss")}, {"status", kept("status")},
-                {"error", New JObject From {{"groupId", 0}, {"name", "NO_ERROR"}, {"description", "No Error"}}}}
+            Dim result = Obj("messageId", entry("messageId"), "to", entry("to"), "sentAt", entry("sentAt"),
+                             "doneAt", DateTime.Now.ToString("yyyy-MM-ddTHH:mm:ss"), "status", entry("status"),
+                             "error", Obj("groupId", 0, "name", "NO_ERROR", "description", "No Error"))
             Try
-                Dim content As New System.Net.Http.StringContent(New JObject From {{"results", New JArray(result)}}.ToString(), Text.Encoding.UTF8, "application/json")
+                Dim content As New System.Net.Http.StringContent(Obj("results", New JArray(result)).ToString(), Text.Encoding.UTF8, "application/json")
                 Await Http.PostAsync(r.Item1, content)
             Catch ex As Exception
                 Console.WriteLine("report to " & r.Item1 & " failed: " & ex.Message)
@@ -84,7 +79,16 @@ Module Gateway
     End Function
 
     Private Function Status(groupId As Integer, groupName As String, name As String, description As String) As JObject
-        Return New JObject From {{"groupId", groupId}, {"groupName", groupName}, {"name", name}, {"description", description}}
+        Return Obj("groupId", groupId, "groupName", groupName, "name", name, "description", description)
+    End Function
+
+    ''' <summary>A JSON object of name/value pairs.</summary>
+    Private Function Obj(ParamArray pairs As Object()) As JObject
+        Dim o As New JObject
+        For i = 0 To pairs.Length - 2 Step 2
+            o(CStr(pairs(i))) = If(TypeOf pairs(i + 1) Is JToken, CType(pairs(i + 1), JToken).DeepClone(), JToken.FromObject(pairs(i + 1)))
+        Next
+        Return o
     End Function
 
 End Module
