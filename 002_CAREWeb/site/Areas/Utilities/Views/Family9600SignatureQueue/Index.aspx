@@ -1,0 +1,5 @@
+<%@ Page Title="9600 signature queue" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>9600 signature queue</h2>
+    <% Html.RenderAction("ListContent", New With {.parentId = Request("parentId")}) %>
+</asp:Content>

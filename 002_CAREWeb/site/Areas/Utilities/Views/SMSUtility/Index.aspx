@@ -1,0 +1,28 @@
+<%@ Page Title="Text messages" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Text messages</h2>
+    <form method="get" action="<%= Url.Action("Filter") %>" id="FilterForm">
+        <select name="ObjectTypeID" id="ObjectTypeID"><option value="0">Families</option><option value="1">Providers</option></select>
+        <label for="Name">Name</label> <input type="text" id="Name" name="Name" />
+        <label for="DivisionID">Division ID</label> <input type="text" id="DivisionID" name="DivisionID" />
+        <label for="ZipCode">Zip code</label> <input type="text" id="ZipCode" name="ZipCode" />
+        <label for="IncludeEmergencyContacts">Emergency contacts</label> <select id="IncludeEmergencyContacts" name="IncludeEmergencyContacts"><option value="0">No</option><option value="1">Yes</option></select>
+        <input type="hidden" name="LanguageID" value="" />
+        <input type="button" id="Find" value="Find" />
+    </form>
+    <% Html.RenderPartial("_SendForm", New List(Of CAREData.SMSUtility_lstFamilyProvider_Result)) %>
+    <script type="text/javascript">
+        // The contacts matching the criteria come from the Filter JSON action.
+        document.getElementById("Find").onclick = function () {
+            var f = document.getElementById("FilterForm"), q = [];
+            Array.prototype.forEach.call(f.elements, function (e) { if (e.name) q.push(e.name + "=" + encodeURIComponent(e.value)); });
+            var r = new XMLHttpRequest(); r.open("GET", f.action + "?" + q.join("&"));
+            r.onload = function () {
+                var s = document.getElementById("Contacts"); s.innerHTML = "";
+                JSON.parse(r.responseText).unassigned.forEach(function (c) { s.add(new Option(c.Display, c.ID)); });
+                document.getElementById("SendObjectTypeID").value = document.getElementById("ObjectTypeID").value;
+            };
+            r.send();
+        };
+    </script>
+</asp:Content>

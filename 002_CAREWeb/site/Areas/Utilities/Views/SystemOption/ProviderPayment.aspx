@@ -1,0 +1,4 @@
+<%@ Page Title="System options" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <% Html.RenderPartial("_Options", New String() {"ProviderPayment", "TimeSheetsPerControlNumber", "LinesPerCheckStub", "TimeSheetStatusEntriesPerBatch", "DefaultTimeSheetFixedDay", "TimeSheetAndPPRPrintingDisableDate"}) %>
+</asp:Content>
