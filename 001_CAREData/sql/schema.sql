@@ -5080,6 +5080,5 @@ CREATE TABLE "tblStage1Invoicing" (
     "OADescription" text,
     "Amount" numeric(19,4),
     "ImportDate" timestamp NOT NULL,
-    "ImportUserID" integer,
     PRIMARY KEY ("Stage1InvoicingID")
 );

@@ -36,7 +36,7 @@ Public Class Family9600SignatureQueueRepository
         Return result
     End Function
     Public Function ListOf9600(Optional ByVal familyID As Integer = Nothing) As List(Of Family_lstELCD9600_Result)
-        Dim TempList = Entities.Family_lstELCD9600(Me.UserID).ToList
+        Dim TempList = Entities.Family_lstELCD9600(familyID).ToList
         Dim result = TempList
         Return result
     End Function

@@ -357,10 +357,9 @@ $$;
 CREATE OR REPLACE FUNCTION "sinsStage1Invoicing"() RETURNS void
 LANGUAGE sql AS $$
     INSERT INTO "tblStage1Invoicing" ("CaseNumber", "PID", "ParticipantLastName", "ParticipantFirstName", "ChildLastName",
-        "ChildFirstName", "StartDate", "StopDate", "ServiceMonthYear", "OADescription", "Amount", "ImportDate", "ImportUserID")
+        "ChildFirstName", "StartDate", "StopDate", "ServiceMonthYear", "OADescription", "Amount", "ImportDate")
     SELECT i."CaseNumber", i."PID", i."ParticipantLastName", i."ParticipantFirstName", i."ChildLastName", i."ChildFirstName",
-        i."StartDate", i."StopDate", i."ServiceMonthYear", i."OADescription", i."Amount", localtimestamp,
-        nullif(current_setting('care.user_id', true), '')::integer
+        i."StartDate", i."StopDate", i."ServiceMonthYear", i."OADescription", i."Amount", localtimestamp
     FROM "tblStage1Invoicing_Import" i;
     DELETE FROM "tblStage1Invoicing_Import";
 $$;
@@ -446,4 +445,16 @@ BEGIN
     END LOOP;
     RETURN added;
 END
+$$;
+
+-- The form's empty compliance type comes as the number 0, a chosen one as text.
+CREATE OR REPLACE FUNCTION "spComplianceTaskBatch_CARENet"("criDivisionID" text, "criComplianceTaskID" text,
+    "criComplianceTypeID" integer, "criSpecialistID" text DEFAULT NULL, "criDueDate" text DEFAULT NULL,
+    "criTermDenied" text DEFAULT NULL, "criEffectiveDate" text DEFAULT NULL, "criScheduleDateFrom" text DEFAULT NULL,
+    "criScheduleDateTo" text DEFAULT NULL, "criProviderID" text DEFAULT NULL, "criProviderTypeID" text DEFAULT NULL,
+    "criSpecialistAssignedID" text DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    SELECT "spComplianceTaskBatch_CARENet"("criDivisionID", "criComplianceTaskID", "criComplianceTypeID"::text, "criSpecialistID",
+        "criDueDate", "criTermDenied", "criEffectiveDate", "criScheduleDateFrom", "criScheduleDateTo", "criProviderID",
+        "criProviderTypeID", "criSpecialistAssignedID", "criUserID")
 $$;
