@@ -460,6 +460,8 @@ Public Class DatabaseUtilities
         For Each pm In procParameters
             If pm.Value Is Nothing AndAlso pm.Direction = ParameterDirection.Input Then Continue For
             Dim storeParm = Query.Parameters.AddWithValue(pm.ParameterName.TrimStart("@"c), If(pm.Value, DBNull.Value))
+            ' A string (a form value passed on as typed) goes untyped, so PostgreSQL converts it to the parameter's type as SQL Server does.
+            If TypeOf pm.Value Is String Then storeParm.NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Unknown
             storeParm.Direction = pm.Direction
             If pm.Direction <> ParameterDirection.Output Then Arguments.Add("""" & storeParm.ParameterName & """ => @" & storeParm.ParameterName)
         Next
