@@ -59,7 +59,7 @@ BEGIN
     VALUES (att, kid, prov, cls, '2026-02-02', 8, pt, false, true, false, false), (att + 1, kid, prov, cls, '2026-02-03', 5, pt, false, true, false, false);
     INSERT INTO "tblAttendanceDetail" ("AttendanceDetailID", "AttendanceID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID", "ManualEntry")
     SELECT (SELECT coalesce(max("AttendanceDetailID"), 0) FROM "tblAttendanceDetail") + i, att + i - 1,
-           '2026-02-01 08:00'::timestamp + (i - 1) * interval '1 day', '2026-02-01 08:00'::timestamp + (i - 1) * interval '1 day' + (CASE i WHEN 1 THEN 8 ELSE 5 END) * interval '1 hour',
+           '2026-02-02 08:00'::timestamp + (i - 1) * interval '1 day', '2026-02-02 08:00'::timestamp + (i - 1) * interval '1 day' + (CASE i WHEN 1 THEN 8 ELSE 5 END) * interval '1 hour',
            CASE i WHEN 1 THEN 8 ELSE 5 END, prog, cls, i = 2
     FROM generate_series(1, 2) i;
     INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",

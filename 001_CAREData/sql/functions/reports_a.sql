@@ -492,3 +492,361 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
     GROUP BY l."ProgramID" ORDER BY 2
 $$;
+
+-- Attendance against enrollment: each scheduled weekday of the children selected with scheduled and actual hours,
+-- the variance, the day's absence and CDE category, and the special need adjustment factors.
+CREATE OR REPLACE FUNCTION "srptAttendanceEnrollment"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0,
+    "criChildAgeFrom" numeric DEFAULT 0, "criChildAgeTo" numeric DEFAULT 0, "criSpecialNeedID" integer DEFAULT 0,
+    "criAbsenceTypeID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criDisplayAdjFactors" integer DEFAULT 0,
+    "criGroupByProgram" boolean DEFAULT false)
+RETURNS TABLE ("AgencyName" text, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "Classroom" text,
+               "ProgramID" integer, "ProgramName" text, "ProgramNameGroup" text, "GroupDesignation" text, "ChildID" integer,
+               "ChildName" text, "SpecialNeeds" text, "AttendanceDate" timestamp, "ScheduledHours" numeric, "ActualHours" numeric,
+               "DailyVariance" numeric, "AbsenceType" text, "FullTimePlus" integer, "FullTime" integer, "ThreeQuarterTime" integer,
+               "HalfTime" integer, "FullTimePlusAdjustmentFactor" numeric, "FullTimeAdjustmentFactor" numeric,
+               "ThreeQuarterTimeAdjustmentFactor" numeric, "HalfTimeAdjustmentFactor" numeric,
+               "TotalFullTimePlus" bigint, "TotalFullTime" bigint, "TotalThreeQuarterTime" bigint, "TotalHalfTime" bigint,
+               "FullTimePlusAdjustmentFactorTotal" numeric, "FullTimeAdjustmentFactorTotal" numeric,
+               "ThreeQuarterTimeAdjustmentFactorTotal" numeric, "HalfTimeAdjustmentFactorTotal" numeric,
+               "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (
+        SELECT x.*, c."LastName" || ', ' || c."FirstName" cname, c."BirthDate",
+               (SELECT sd."Hours" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) sched,
+               (SELECT max(sn."AdjustmentFactor") FROM "tlnkChildSpecialNeed" cs JOIN "tlkpSpecialNeed" sn USING ("SpecialNeedID")
+                WHERE cs."ChildID" = x."ChildID" AND x.d BETWEEN cs."StartDate" AND coalesce(cs."StopDate", x.d)) adj,
+               (SELECT string_agg(sn."SpecialNeedCode", ',') FROM "tlnkChildSpecialNeed" cs JOIN "tlkpSpecialNeed" sn USING ("SpecialNeedID")
+                WHERE cs."ChildID" = x."ChildID") needs
+        FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID",
+                                     "criProgramGroupID", "criProgramID") x
+        JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+        WHERE (coalesce("criFamilyID", 0) = 0 OR x."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR x."ChildID" = "criChildID")
+          AND (coalesce("criAbsenceTypeID", 0) = 0 OR x."AbsenceTypeID" = "criAbsenceTypeID")
+          AND (coalesce("criChildAgeFrom", 0) = 0 OR extract(year FROM age("criStartDate", c."BirthDate")) >= "criChildAgeFrom")
+          AND (coalesce("criChildAgeTo", 0) = 0 OR extract(year FROM age("criStartDate", c."BirthDate")) <= "criChildAgeTo")
+          AND (coalesce("criSpecialNeedID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" cs WHERE cs."ChildID" = x."ChildID" AND cs."SpecialNeedID" = "criSpecialNeedID")))
+    SELECT (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1), x."ProviderID", pr."ProviderName", x."ClassroomID",
+           cl."ClassName", x."ProgramID", p."ProgramName", CASE WHEN "criGroupByProgram" THEN p."ProgramName" ELSE '' END,
+           CASE WHEN "criGroupByProgram" THEN p."ProgramName" ELSE cl."ClassName" END, x."ChildID", x.cname, x.needs, x.d::timestamp,
+           coalesce(x.sched, 0), x."Hours", x."Hours" - coalesce(x.sched, 0), t."AbsenceType", x."FTP", x."FT", x."TQT", x."HT",
+           x."FTP" * coalesce(x.adj, 1), x."FT" * coalesce(x.adj, 1), x."TQT" * coalesce(x.adj, 1), x."HT" * coalesce(x.adj, 1),
+           sum(x."FTP") OVER w, sum(x."FT") OVER w, sum(x."TQT") OVER w, sum(x."HT") OVER w,
+           sum(x."FTP" * coalesce(x.adj, 1)) OVER w, sum(x."FT" * coalesce(x.adj, 1)) OVER w,
+           sum(x."TQT" * coalesce(x.adj, 1)) OVER w, sum(x."HT" * coalesce(x.adj, 1)) OVER w, "criStartDate", "criStopDate"
+    FROM x JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID" LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID" LEFT JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = x."AbsenceTypeID"
+    WINDOW w AS (PARTITION BY x."ChildID", x."ProviderID")
+    ORDER BY pr."ProviderName", 9, x.cname, x.d
+$$;
+
+-- Attendance exceptions: attended days of the children selected whose hours, weekly hours, variance from the
+-- schedule, days attended in the period or manual entries fall in the ranges given.
+CREATE OR REPLACE FUNCTION "srptAttendanceException"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criProviderTypeID" integer DEFAULT 0, "criDailyHoursFrom" numeric DEFAULT NULL, "criDailyHoursTo" numeric DEFAULT NULL,
+    "criWeeklyHoursFrom" numeric DEFAULT NULL, "criWeeklyHoursTo" numeric DEFAULT NULL, "criDailyVarianceFrom" numeric DEFAULT NULL,
+    "criDailyVarianceTo" numeric DEFAULT NULL, "criAttendanceDaysFrom" numeric DEFAULT NULL, "criAttendanceDaysTo" numeric DEFAULT NULL,
+    "criManualEntriesFrom" numeric DEFAULT NULL, "criManualEntriesTo" numeric DEFAULT NULL)
+RETURNS TABLE ("Division" text, "ProviderID" integer, "Provider" text, "ProviderName" text, "SpecialistLastName" text,
+               "SpecialistFirstName" text, "FamilyID" integer, "FamilyFirstName" text, "FamilyLastName" text, "ChildID" integer,
+               "ChildFirstName" text, "ChildLastName" text, "AttendanceDate" timestamp, "ScheduledHours" numeric,
+               "ReportedHours" numeric, "DailyVariance" numeric, "ManualEntry" boolean, "PaymentType" text,
+               "ScheduleProgramName" text, "AttendanceProgramName" text)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (
+        SELECT x.*, (SELECT sd."Hours" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) sched,
+               (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) sprog,
+               (SELECT sd."PaymentTypeID" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) ptype,
+               sum(x."Hours") OVER (PARTITION BY x."ChildID", x."ProviderID", date_trunc('week', x.d)) weekly,
+               sum(x."Attended"::int) OVER (PARTITION BY x."ChildID", x."ProviderID") days,
+               sum(x."ManualEntry"::int) OVER (PARTITION BY x."ChildID", x."ProviderID") manual
+        FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", "criSpecialistID", "criProviderID",
+                                     "criClassroomID", "criProgramGroupID", "criProgramID") x)
+    SELECT dv."Division", x."ProviderID", pr."ProviderName", pr."ProviderName", sp."LastName", sp."FirstName", f."FamilyID",
+           f."PrimaryFirstName", f."PrimaryLastName", c."ChildID", c."FirstName", c."LastName", x.d::timestamp, coalesce(x.sched, 0),
+           x."Hours", x."Hours" - coalesce(x.sched, 0), x."ManualEntry", pt."PaymentType", sp2."ProgramName", ap."ProgramName"
+    FROM x JOIN "tblChild" c ON c."ChildID" = x."ChildID" JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID" LEFT JOIN "tlkpDivision" dv ON dv."DivisionID" = f."DivisionID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = x.ptype LEFT JOIN "tblProgram" sp2 ON sp2."ProgramID" = x.sprog
+    LEFT JOIN "tblProgram" ap ON ap."ProgramID" = x."ProgramID"
+    LEFT JOIN LATERAL (SELECT s.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" s USING ("SpecialistID")
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE x."Attended" AND (coalesce("criProviderTypeID", 0) = 0 OR pr."ProviderTypeID" = "criProviderTypeID")
+      AND x."Hours" BETWEEN coalesce("criDailyHoursFrom", 0) AND coalesce("criDailyHoursTo", 24)
+      AND x.weekly BETWEEN coalesce("criWeeklyHoursFrom", 0) AND coalesce("criWeeklyHoursTo", 168)
+      AND x."Hours" - coalesce(x.sched, 0) BETWEEN coalesce("criDailyVarianceFrom", -24) AND coalesce("criDailyVarianceTo", 24)
+      AND x.days BETWEEN coalesce("criAttendanceDaysFrom", 0) AND coalesce("criAttendanceDaysTo", 366)
+      AND x.manual BETWEEN coalesce("criManualEntriesFrom", 0) AND coalesce("criManualEntriesTo", 366)
+    ORDER BY pr."ProviderName", c."LastName", c."FirstName", x.d
+$$;
+
+-- One child's attendance at a provider: each day's times in and out (current and archived attendance).
+CREATE OR REPLACE FUNCTION "srptAttendanceHistory"("criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAttendanceID" integer DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "AttendanceDate" timestamp, "AttendanceDay" text, "TimeIn" timestamp, "TimeOut" timestamp, "Hours" numeric,
+               "TotalHours" numeric, "ProgramCode" text, "ClassName" text, "Breakfast" boolean, "Lunch" boolean, "Snack" boolean,
+               "Dinner" boolean, "AbsenceTypeID" smallint, "CareTimeID" integer, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH a AS (
+        SELECT a."ChildID", a."ProviderID", a."AttendanceDate", a."TotalHours", a."CareTimeID", a."Breakfast", a."Lunch", a."Snack",
+               a."Dinner", d."TimeIn", d."TimeOut", d."Hours", d."ProgramID", coalesce(d."ClassroomID", a."ClassroomID") cls
+        FROM "tblAttendance" a LEFT JOIN "tblAttendanceDetail" d ON d."AttendanceID" = a."AttendanceID"
+        WHERE coalesce("criAttendanceID", 0) = 0 OR a."AttendanceID" = "criAttendanceID"
+        UNION ALL
+        SELECT a."ChildID", a."ProviderID", a."AttendanceDate", a."TotalHours", a."CareTimeID", a."Breakfast", a."Lunch", a."Snack",
+               a."Dinner", d."TimeIn", d."TimeOut", d."Hours", d."ProgramID", coalesce(d."ClassroomID", a."ClassroomID")
+        FROM "tblAttendanceHistory" a LEFT JOIN "tblAttendanceHistoryDetail" d ON d."AttendanceHistoryID" = a."AttendanceHistoryID"
+        WHERE coalesce("criAttendanceID", 0) = 0)
+    SELECT c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProviderID", p."ProviderName", t."ProviderType", a."AttendanceDate",
+           to_char(a."AttendanceDate", 'FMDay'), a."TimeIn", a."TimeOut", a."Hours", a."TotalHours", pg."ProgramCode", cl."ClassName",
+           a."Breakfast", a."Lunch", a."Snack", a."Dinner",
+           (SELECT ca."AbsenceTypeID" FROM "tblChildAbsence" ca WHERE ca."ChildID" = a."ChildID" AND a."AttendanceDate" BETWEEN ca."AbsenceStartDate" AND ca."AbsenceStopDate" LIMIT 1),
+           a."CareTimeID", "criStartDate", "criStopDate"
+    FROM a JOIN "tblChild" c ON c."ChildID" = a."ChildID" JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = a."ProgramID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = a.cls
+    WHERE (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND a."AttendanceDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+    ORDER BY p."ProviderName", a."AttendanceDate", a."TimeIn"
+$$;
+
+-- The attendance calendar that payment entry shows: each day of the period with the child's times or absence, and
+-- the week's, evening/weekend and month's hours.
+CREATE OR REPLACE FUNCTION "srptAttendanceHistory_PPEntry"("criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text, "MonthYear" text, "WeekNum" integer,
+               "CalendarDate" timestamp, "AttendanceDay" text, "TimeStr" text, "AbsenceType" text, "RegTotals" numeric,
+               "EveningWeekendTotals" numeric, "Totals" numeric, "EveningWeekendPercent" numeric, "A" integer, "CalcGrandTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT g::date d, (SELECT sum(a."TotalHours") FROM "tblAttendance" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date) hrs,
+               (SELECT string_agg(to_char(x."TimeIn", 'HH12:MI AM') || '-' || to_char(x."TimeOut", 'HH12:MI AM'), ' ' ORDER BY x."TimeIn")
+                FROM "tblAttendance" a JOIN "tblAttendanceDetail" x ON x."AttendanceID" = a."AttendanceID"
+                WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date) times,
+               (SELECT t."AbsenceType" FROM "tblChildAbsence" ca JOIN "tlkpAbsenceType" t USING ("AbsenceTypeID")
+                WHERE ca."ChildID" = "criChildID" AND g::date BETWEEN ca."AbsenceStartDate"::date AND ca."AbsenceStopDate"::date LIMIT 1) absence
+        FROM generate_series("criStartDate", "criStopDate", interval '1 day') g)
+    SELECT c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProviderID", p."ProviderName", to_char(d.d, 'FMMonth YYYY'),
+           extract(week FROM d.d)::int, d.d::timestamp, to_char(d.d, 'Dy'), d.times, d.absence,
+           CASE WHEN extract(isodow FROM d.d) < 6 THEN coalesce(d.hrs, 0) ELSE 0 END,
+           CASE WHEN extract(isodow FROM d.d) >= 6 THEN coalesce(d.hrs, 0) ELSE 0 END, coalesce(d.hrs, 0),
+           round(100 * sum(CASE WHEN extract(isodow FROM d.d) >= 6 THEN coalesce(d.hrs, 0) ELSE 0 END) OVER () / nullif(sum(coalesce(d.hrs, 0)) OVER (), 0), 2),
+           (d.hrs IS NOT NULL)::int, sum(coalesce(d.hrs, 0)) OVER ()
+    FROM d CROSS JOIN "tblChild" c CROSS JOIN "tblProvider" p
+    WHERE c."ChildID" = "criChildID" AND p."ProviderID" = "criProviderID"
+    ORDER BY d.d
+$$;
+
+-- The payments already made to the provider for the child in the period (the payment entry calendar's sub-report).
+CREATE OR REPLACE FUNCTION "srptAttendanceHistory_PPEntry_Calculation"("criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "PaymentType" text, "RateType" text, "CareTime" text, "PayWho" text,
+               "Rate" numeric, "Units" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", ct."CareTime",
+           CASE WHEN l."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, l."Rate", l."Units", l."Total"
+    FROM "tblAPLedger" l LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
+    WHERE l."ChildID" = "criChildID" AND l."ProviderID" = "criProviderID" AND NOT l."Void"
+      AND l."StartDate" <= coalesce("criStopDate", 'infinity') AND l."StopDate" >= coalesce("criStartDate", '-infinity')
+    ORDER BY l."StartDate", l."LedgerID"
+$$;
+
+-- Attended hours per month of the families or children selected, grouped by SortGroupBy (1 family, 2 child,
+-- 3 provider, else program), with the average per attended day.
+CREATE OR REPLACE FUNCTION "srptAttendanceHoursByMonth_CARENET"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criScheduleTypeID" integer DEFAULT 0, "criSortGroupBy" integer DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0)
+RETURNS TABLE ("SortGroupBy" integer, "SortGroup1" text, "SortGroup2" text, "FamilyID" integer, "ChildID" integer,
+               "MonthYear" text, "TotalHours" numeric, "AverageHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce("criSortGroupBy", 1),
+           CASE coalesce("criSortGroupBy", 1) WHEN 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" WHEN 2 THEN c."LastName" || ', ' || c."FirstName"
+                WHEN 3 THEN pr."ProviderName" ELSE p."ProgramName" END,
+           c."LastName" || ', ' || c."FirstName", x."FamilyID", x."ChildID", to_char(date_trunc('month', x.d), 'MM/YYYY'),
+           sum(x."Hours"), round(sum(x."Hours") / nullif(sum(x."Attended"::int), 0), 2)
+    FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID",
+                                 "criProgramGroupID", "criProgramID") x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID" JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID" LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    WHERE (coalesce("criFamilyID", 0) = 0 OR x."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR x."ChildID" = "criChildID")
+    GROUP BY 1, 2, 3, x."FamilyID", x."ChildID", date_trunc('month', x.d)
+    HAVING sum(x."Attended"::int) > 0
+    ORDER BY 2, 3, date_trunc('month', x.d)
+$$;
+
+-- Attendance sheets by batch (control number): each sheet with its child, the family's specialist and the status
+-- group of its program (else its latest status).
+CREATE OR REPLACE FUNCTION "srptTimeSheetBatch"("criTimeSheetControlNumber" integer DEFAULT 0, "criDivision" integer DEFAULT 0,
+    "criUserID" integer DEFAULT 0, "criStartRangeDate" timestamp DEFAULT NULL, "criEndRangeDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("BatchNumber" integer, "BatchCreated" timestamp, "BatchCreatedByUser" text, "TimeSheetID" integer, "ChildID" integer,
+               "ChildName" text, "SpecialistName" text, "MonthOfService" text, "TimeSheetStatusGroup" text)
+LANGUAGE sql STABLE AS $$
+    SELECT t."ControlNumber", t."DateCreated", u."FirstName" || ' ' || u."LastName", t."TimeSheetID", c."ChildID",
+           c."LastName" || ', ' || c."FirstName", sp."LastName" || ', ' || sp."FirstName", to_char(t."StartDate", 'FMMonth YYYY'),
+           coalesce((SELECT g."TimeSheetStatusGroup" FROM "tlnkTimeSheetStatusGroupProgram" gp JOIN "tlkpTimeSheetStatusGroup" g USING ("TimeSheetStatusGroupID")
+                     WHERE gp."ProgramID" = t."ProgramID" LIMIT 1),
+                    (SELECT s."TimeSheetStatus" FROM "tlnkTimeSheetTimeSheetStatus" ts JOIN "tlkpTimeSheetStatus" s USING ("TimeSheetStatusID")
+                     WHERE ts."TimeSheetID" = t."TimeSheetID" ORDER BY ts."StatusDate" DESC LIMIT 1))
+    FROM "tblTimeSheet" t JOIN "tblChild" c ON c."ChildID" = t."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = t."UserID"
+    LEFT JOIN LATERAL (SELECT s.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" s USING ("SpecialistID")
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE (coalesce("criTimeSheetControlNumber", 0) = 0 OR t."ControlNumber" = "criTimeSheetControlNumber")
+      AND (coalesce("criDivision", 0) = 0 OR f."DivisionID" = "criDivision") AND (coalesce("criUserID", 0) = 0 OR t."UserID" = "criUserID")
+      AND t."DateCreated"::date BETWEEN coalesce("criStartRangeDate", '-infinity')::date AND coalesce("criEndRangeDate", 'infinity')::date
+    ORDER BY t."ControlNumber", c."LastName", c."FirstName"
+$$;
+
+-- Attendance sheets and their statuses (each status entry, or only each sheet's latest with CurrentStatus); status
+-- lists are comma-separated IDs to keep (IDList) or to leave out (IsNotList).
+CREATE OR REPLACE FUNCTION "srptTimeSheetStatus_CAREnet"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criChildID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProviderSpecialistID" integer DEFAULT 0, "criTimeSheetStatusIDList" text DEFAULT NULL,
+    "criTimeSheetStatusIDIsNotList" text DEFAULT NULL, "criPaymentTechnicianIDs" text DEFAULT NULL, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criStatusUserID" integer DEFAULT 0, "criSortBy" integer DEFAULT 0,
+    "criStatusStartDate" timestamp DEFAULT NULL, "criStatusStopDate" timestamp DEFAULT NULL, "criServiceStartDate" timestamp DEFAULT NULL,
+    "criServiceStopDate" timestamp DEFAULT NULL, "criCurrentStatus" boolean DEFAULT false)
+RETURNS TABLE ("SortBy" text, "TimeSheetID" integer, "ScheduleID" integer, "ChildID" integer, "LastName" text, "FirstName" text,
+               "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "ProviderID" integer, "ProviderName" text,
+               "ProgramName" text, "StartDate" timestamp, "StopDate" timestamp, "DateCreated" timestamp, "UserFirstName" text,
+               "UserLastName" text, "TimeSheetStatusID" integer, "TimeSheetStatus" text, "StatusDate" timestamp,
+               "StatusUserFirstName" text, "StatusUserLastName" text, "PaymentTechName" text, "PaymentNotes" text, "FamilyNotes" text)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE "criSortBy" WHEN 2 THEN c."LastName" || ', ' || c."FirstName" WHEN 3 THEN s."TimeSheetStatus" ELSE p."ProviderName" END,
+           t."TimeSheetID", t."ScheduleID", c."ChildID", c."LastName", c."FirstName", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName",
+           p."ProviderID", p."ProviderName", pg."ProgramName", t."StartDate", t."StopDate", t."DateCreated", u."FirstName", u."LastName",
+           s."TimeSheetStatusID", s."TimeSheetStatus", ts."StatusDate", su."FirstName", su."LastName", pu."FirstName" || ' ' || pu."LastName",
+           sc."PaymentTechnicianNotes", sc."ProviderPaymentNotes"
+    FROM "tblTimeSheet" t JOIN "tblChild" c ON c."ChildID" = t."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = t."ProgramID"
+    LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = t."ScheduleID" LEFT JOIN "tlkpUser" u ON u."UserID" = t."UserID"
+    JOIN "tlnkTimeSheetTimeSheetStatus" ts ON ts."TimeSheetID" = t."TimeSheetID"
+    JOIN "tlkpTimeSheetStatus" s ON s."TimeSheetStatusID" = ts."TimeSheetStatusID"
+    LEFT JOIN "tlkpUser" su ON su."UserID" = ts."EntryUserID" LEFT JOIN "tlkpUser" pu ON pu."UserID" = p."PaymentTechnician"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR t."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criProviderAPID", '') = '' OR p."ProviderAPID" = "criProviderAPID")
+      AND (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criTimeSheetStatusIDList", '') = '' OR s."TimeSheetStatusID"::text = ANY (string_to_array(replace("criTimeSheetStatusIDList", ' ', ''), ',')))
+      AND (coalesce("criTimeSheetStatusIDIsNotList", '') = '' OR NOT s."TimeSheetStatusID"::text = ANY (string_to_array(replace("criTimeSheetStatusIDIsNotList", ' ', ''), ',')))
+      AND (coalesce("criPaymentTechnicianIDs", '') = '' OR p."PaymentTechnician"::text = ANY (string_to_array(replace("criPaymentTechnicianIDs", ' ', ''), ',')))
+      AND (coalesce("criTimeSheetIDStart", 0) = 0 OR t."TimeSheetID" >= "criTimeSheetIDStart") AND (coalesce("criTimeSheetIDStop", 0) = 0 OR t."TimeSheetID" <= "criTimeSheetIDStop")
+      AND (coalesce("criStatusUserID", 0) = 0 OR ts."EntryUserID" = "criStatusUserID")
+      AND ts."StatusDate" BETWEEN coalesce("criStatusStartDate", '-infinity') AND coalesce("criStatusStopDate", 'infinity')
+      AND t."StartDate" <= coalesce("criServiceStopDate", 'infinity') AND t."StopDate" >= coalesce("criServiceStartDate", '-infinity')
+      AND (NOT coalesce("criCurrentStatus", false) OR ts."TimeSheetTimeSheetStatusID" = (SELECT x."TimeSheetTimeSheetStatusID" FROM "tlnkTimeSheetTimeSheetStatus" x
+                WHERE x."TimeSheetID" = t."TimeSheetID" ORDER BY x."StatusDate" DESC, x."TimeSheetTimeSheetStatusID" DESC LIMIT 1))
+    ORDER BY 1, t."TimeSheetID", ts."StatusDate"
+$$;
+
+-- The same status entries counted by status (the sub-report).
+CREATE OR REPLACE FUNCTION "srptTimeSheetStatus_TotalByStatus_CAREnet"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criChildID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProviderSpecialistID" integer DEFAULT 0, "criTimeSheetStatusIDList" text DEFAULT NULL,
+    "criTimeSheetStatusIDIsNotList" text DEFAULT NULL, "criPaymentTechnicianIDs" text DEFAULT NULL, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criStatusUserID" integer DEFAULT 0, "criSortBy" integer DEFAULT 0,
+    "criStatusStartDate" timestamp DEFAULT NULL, "criStatusStopDate" timestamp DEFAULT NULL, "criServiceStartDate" timestamp DEFAULT NULL,
+    "criServiceStopDate" timestamp DEFAULT NULL, "criCurrentStatus" boolean DEFAULT false)
+RETURNS TABLE ("TimesheetStatus" text, "Total" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT x."TimeSheetStatus", count(*)
+    FROM "srptTimeSheetStatus_CAREnet"("criDivisionID", "criFamilyID", "criChildID", "criProgramID", "criSpecialistID", "criProviderID",
+        "criProviderAPID", "criProviderSpecialistID", "criTimeSheetStatusIDList", "criTimeSheetStatusIDIsNotList", "criPaymentTechnicianIDs",
+        "criTimeSheetIDStart", "criTimeSheetIDStop", "criStatusUserID", "criSortBy", "criStatusStartDate", "criStatusStopDate",
+        "criServiceStartDate", "criServiceStopDate", "criCurrentStatus") x
+    GROUP BY x."TimeSheetStatus" ORDER BY 1
+$$;
+
+-- The audit log entries in the period that the criteria select (the user's division with UserDivisionID).
+CREATE OR REPLACE FUNCTION "srptAuditLog"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criAuditLogCategoryID" integer DEFAULT NULL, "criAuditLogItemID" integer DEFAULT NULL, "criAuditLogActionID" integer DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criUserDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL)
+RETURNS TABLE ("AuditLogDate" timestamp, "UserID" integer, "FirstName" text, "LastName" text, "AuditLogCategory" text,
+               "AuditLogItem" text, "AuditLogAction" text, "ID" integer, "Name" text, "AuditLogDetail" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."AuditLogDate", l."UserID", u."FirstName", u."LastName", c."AuditLogCategory", i."AuditLogItem", a."AuditLogAction",
+           coalesce(l."ChildID", l."FamilyID", l."ProviderID", l."ScheduleID"),
+           coalesce(nullif(concat_ws(' ', l."ChildFirstName", l."ChildLastName"), ''), nullif(concat_ws(' ', l."FamilyFirstName", l."FamilyLastName"), ''), l."ProviderName"),
+           l."AuditLogDetail"
+    FROM "tblAuditLog" l LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+    LEFT JOIN "tlkpAuditLogItem" i ON i."AuditLogItemID" = l."AuditLogItemID" LEFT JOIN "tlkpAuditLogCategory" c ON c."AuditLogCategoryID" = i."AuditLogCategoryID"
+    LEFT JOIN "tlkpAuditLogAction" a ON a."AuditLogActionID" = l."AuditLogActionID"
+    WHERE l."AuditLogDate" >= coalesce("criStartDate", '-infinity') AND l."AuditLogDate" < coalesce("criStopDate" + interval '1 day', 'infinity')
+      AND ("criAuditLogCategoryID" IS NULL OR i."AuditLogCategoryID" = "criAuditLogCategoryID")
+      AND ("criAuditLogItemID" IS NULL OR l."AuditLogItemID" = "criAuditLogItemID") AND ("criAuditLogActionID" IS NULL OR l."AuditLogActionID" = "criAuditLogActionID")
+      AND ("criUserID" IS NULL OR l."UserID" = "criUserID") AND (coalesce("criUserDivisionID", 0) = 0 OR u."DivisionID" = "criUserDivisionID")
+      AND (coalesce("criFamilyID", 0) = 0 OR l."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID") AND (coalesce("criScheduleID", 0) = 0 OR l."ScheduleID" = "criScheduleID")
+    ORDER BY l."AuditLogDate", l."AuditLogID"
+$$;
+
+-- Families whose CalWORKs stage (1–3 stop dates, 4 cash aid term date, 5 ineligibility date) expires in the month;
+-- TerminationStatus 0 active families, 1 terminated ones (as of the effective date), 2 both.
+CREATE OR REPLACE FUNCTION "srptCalWORKsExpiration"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criCalWORKsStageID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criTerminationStatus" integer DEFAULT 2, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "StageExpirationDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT x."FamilyID", x.name, x.exp
+    FROM (SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName" name, f."TermDate", f."DivisionID",
+                 CASE "criCalWORKsStageID" WHEN 1 THEN f."Stage1Stop" WHEN 2 THEN f."Stage2Stop" WHEN 3 THEN f."Stage3Stop"
+                      WHEN 4 THEN f."CashAidTermDate" WHEN 5 THEN f."IneligibilityDate" END exp
+          FROM "tblFamily" f) x
+    WHERE x.exp BETWEEN "criStartDate" AND "criStopDate" AND (coalesce("criDivisionID", 0) = 0 OR x."DivisionID" = "criDivisionID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criTerminationStatus", 2) = 2
+           OR ("criTerminationStatus" = 1) = (x."TermDate" IS NOT NULL AND x."TermDate" <= coalesce("criEffectiveDate", now())))
+    ORDER BY x.exp, x.name
+$$;
+
+-- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0) or
+-- program (1), of the user (0: all).
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0, "criSortBy" integer DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
+               "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
+               "ProgramCode" text, "ProgramName" text, "UserName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", r."TransactionDate", t."TransactionType", m."PaymentMethod",
+           r."InvoiceID", r."Description", r."AppliedAmount", r."ReferenceNo", p."ProgramCode", p."ProgramName", u."FirstName" || ' ' || u."LastName"
+    FROM "tblCashReceiptResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = r."TransactionTypeID" LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = r."PaymentMethodID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = r."ProgramID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+    ORDER BY CASE WHEN "criSortBy" = 1 THEN p."ProgramName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", r."TransactionDate"
+$$;
+
+-- The receipts that cannot post: applied to no invoice of the family, or more than the payment.
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegisterExceptions"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
+               "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
+               "ProgramCode" text, "ProgramName" text, "UserName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x.* FROM "srptCashReceiptRegister"("criDivisionID", "criUserID", 0) x
+    JOIN "tblCashReceiptResult" r ON r."FamilyID" = x."FamilyID" AND r."InvoiceID" = x."InvoiceID" AND r."TransactionDate" = x."TransactionDate"
+    WHERE r."AppliedAmount" > r."PaymentAmount"
+       OR NOT EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."InvoiceID" = r."InvoiceID" AND l."FamilyID" = r."FamilyID")
+$$;
+
+-- The receipt register as receipts to the families: each receipt with the family's and the agency's addresses.
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister_MimeNo"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+RETURNS TABLE ("CashReceiptID" integer, "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyAddress" text,
+               "FamilyCity" text, "FamilyState" text, "FamilyZip" text, "TransactionDate" timestamp, "TransactionAmount" numeric,
+               "AppliedAmount" numeric, "ReferenceNo" text, "InvoiceInfo" text, "UserName" text, "AgencyName" text, "AgencyAddress" text,
+               "AgencyCity" text, "AgencyState" text, "AgencyZip" text, "AgencyPhone" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."CashReceiptID", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."Address1", f."City", f."State", f."ZipCode",
+           r."TransactionDate", r."PaymentAmount", r."AppliedAmount", r."ReferenceNo", 'Invoice ' || r."InvoiceID" || ' ' || coalesce(r."Description", ''),
+           u."FirstName" || ' ' || u."LastName", a."AgencyName", a."Address1", a."City", a."State", a."ZipCode", a."Phone"
+    FROM "tblCashReceiptResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
+    LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", r."TransactionDate"
+$$;
