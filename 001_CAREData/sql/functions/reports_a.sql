@@ -850,3 +850,292 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", r."TransactionDate"
 $$;
+
+-- Caseload: the children with a schedule that the criteria select, grouped by GroupBy (ReportFormat 1 specialist,
+-- 2 provider, 3 program, else zip code group), with the family's certification and the child's age and program.
+CREATE OR REPLACE FUNCTION "srptCaseload"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criChildAgeFrom" numeric DEFAULT 0, "criChildAgeTo" numeric DEFAULT 0,
+    "criScheduleStartDateFrom" timestamp DEFAULT NULL, "criScheduleStartDateTo" timestamp DEFAULT NULL,
+    "criScheduleStopDateFrom" timestamp DEFAULT NULL, "criScheduleStopDateTo" timestamp DEFAULT NULL,
+    "criCertStartDateFrom" timestamp DEFAULT NULL, "criCertStartDateTo" timestamp DEFAULT NULL,
+    "criCertStopDateFrom" timestamp DEFAULT NULL, "criCertStopDateTo" timestamp DEFAULT NULL, "criTerminatedChildren" boolean DEFAULT false,
+    "criEffectiveDateFrom" timestamp DEFAULT NULL, "criEffectiveDateTo" timestamp DEFAULT NULL,
+    "criProgramEffectiveDateFrom" timestamp DEFAULT NULL, "criProgramEffectiveDateTo" timestamp DEFAULT NULL,
+    "criEnrollmentStopDateFrom" timestamp DEFAULT NULL, "criEnrollmentStopDateTo" timestamp DEFAULT NULL,
+    "criReportFormat" integer DEFAULT 0, "criVariable" integer DEFAULT 2, "CriShowPrimarySpecialist" integer DEFAULT 1,
+    "criZipCodeGroupID" integer DEFAULT 0)
+RETURNS TABLE ("GroupID" integer, "GroupLabel" text, "GroupName" text, "FamilyID" integer, "FamilyName" text, "PrimaryHomePhone" text,
+               "SpecialistName" text, "CertStartDate" timestamp, "CertStopDate" timestamp, "ChildID" integer, "ChildName" text,
+               "BirthDate" timestamp, "ChildAge" numeric, "ScheduleID" integer, "ProviderName" text, "ScheduleStartDate" timestamp,
+               "ScheduleStopDate" timestamp, "ProgramName" text, "ProgramFrom" timestamp, "ProgramTo" timestamp, "ProgramToDay" integer,
+               "ProgramFromYear" integer, "ProgramFromMonth" integer, "ProgramFromDay" integer, "ProgramToYear" integer, "ProgramToMonth" integer,
+               "FamilyCount" bigint, "ChildCount" bigint, "ChildGroupCount" bigint, "RecordCountTotal" bigint,
+               "Cri_DivisionName" text, "Cri_SpecialistName" text, "Cri_ProviderName" text, "Cri_ClassroomName" text, "Cri_ProgramName" text,
+               "Cri_ProgramGroupName" text, "Cri_ReportFormatName" text, "Cri_ChildAgeFrom" numeric, "Cri_ChildAgeTo" numeric,
+               "Cri_ScheduleStartDateFrom" timestamp, "Cri_ScheduleStartDateTo" timestamp, "Cri_ScheduleStopDateFrom" timestamp,
+               "Cri_ScheduleStopDateTo" timestamp, "Cri_CertStartDateFrom" timestamp, "Cri_CertStartDateTo" timestamp,
+               "Cri_CertStopDateFrom" timestamp, "Cri_CertStopDateTo" timestamp, "Cri_EffectiveDateFrom" timestamp, "Cri_EffectiveDateTo" timestamp,
+               "Cri_EnrollmentStopDateFrom" timestamp, "Cri_EnrollmentStopDateTo" timestamp, "Cri_TerminatedChildren" boolean, "Cri_Variable" integer)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT s.*, c."FirstName", c."LastName", c."BirthDate", c."TermDate" cterm, f."FamilyID" fid, f."PrimaryLastName", f."PrimaryFirstName",
+               f."PrimaryHomePhone", f."CertStartDate", f."CertStopDate", f."ZipCode", p."ProviderName", cp."ProgramID" prog, pg."ProgramName",
+               pg."ProgramGroupID", cp."StartDate" pfrom, cp."StopDate" pto, sp."SpecialistID" spid, sp."LastName" || ', ' || sp."FirstName" spname,
+               extract(year FROM age(coalesce("criEffectiveDateFrom", now()::timestamp), c."BirthDate")) age
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        LEFT JOIN LATERAL (SELECT * FROM "tlnkChildProgram" x WHERE x."ChildID" = c."ChildID" ORDER BY x."StartDate" DESC LIMIT 1) cp ON true
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = cp."ProgramID"
+        LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
+                           WHERE fs."FamilyID" = f."FamilyID" AND (coalesce("CriShowPrimarySpecialist", 1) = 0 OR fs."PrimarySpecialist")
+                           ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND (coalesce("criProgramID", 0) = 0 OR cp."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR pg."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criZipCodeGroupID", 0) = 0 OR f."ZipCode" IN (SELECT z."ZipCode" FROM "tlnkZipCodeGroupZip" z WHERE z."ZipCodeGroupID" = "criZipCodeGroupID"))
+          AND (coalesce("criTerminatedChildren", false) OR c."TermDate" IS NULL)
+          AND ("criScheduleStartDateFrom" IS NULL OR s."StartDate" >= "criScheduleStartDateFrom") AND ("criScheduleStartDateTo" IS NULL OR s."StartDate" <= "criScheduleStartDateTo")
+          AND ("criScheduleStopDateFrom" IS NULL OR s."StopDate" >= "criScheduleStopDateFrom") AND ("criScheduleStopDateTo" IS NULL OR s."StopDate" <= "criScheduleStopDateTo")
+          AND ("criCertStartDateFrom" IS NULL OR f."CertStartDate" >= "criCertStartDateFrom") AND ("criCertStartDateTo" IS NULL OR f."CertStartDate" <= "criCertStartDateTo")
+          AND ("criCertStopDateFrom" IS NULL OR f."CertStopDate" >= "criCertStopDateFrom") AND ("criCertStopDateTo" IS NULL OR f."CertStopDate" <= "criCertStopDateTo")
+          AND ("criEffectiveDateTo" IS NULL OR s."StartDate" <= "criEffectiveDateTo") AND ("criEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", 'infinity') >= "criEffectiveDateFrom")
+          AND ("criProgramEffectiveDateTo" IS NULL OR cp."StartDate" <= "criProgramEffectiveDateTo")
+          AND ("criProgramEffectiveDateFrom" IS NULL OR coalesce(cp."StopDate", 'infinity') >= "criProgramEffectiveDateFrom")
+          AND ("criEnrollmentStopDateFrom" IS NULL OR c."TermDate" >= "criEnrollmentStopDateFrom") AND ("criEnrollmentStopDateTo" IS NULL OR c."TermDate" <= "criEnrollmentStopDateTo")
+          AND (coalesce("criVariable", 2) = 2 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = s."ScheduleID" AND sd."Variable" = ("criVariable" = 1)))),
+    g AS (SELECT r.*, CASE "criReportFormat" WHEN 1 THEN r.spid WHEN 2 THEN r."ProviderID" WHEN 3 THEN r.prog ELSE 0 END gid,
+                 CASE "criReportFormat" WHEN 1 THEN 'Specialist' WHEN 2 THEN 'Provider' WHEN 3 THEN 'Program' ELSE '' END glabel,
+                 CASE "criReportFormat" WHEN 1 THEN r.spname WHEN 2 THEN r."ProviderName" WHEN 3 THEN r."ProgramName" ELSE '' END gname
+          FROM r WHERE (coalesce("criChildAgeFrom", 0) = 0 OR r.age >= "criChildAgeFrom") AND (coalesce("criChildAgeTo", 0) = 0 OR r.age <= "criChildAgeTo"))
+    SELECT g.gid, g.glabel, g.gname, g.fid, g."PrimaryLastName" || ', ' || g."PrimaryFirstName", g."PrimaryHomePhone", g.spname, g."CertStartDate",
+           g."CertStopDate", g."ChildID", g."LastName" || ', ' || g."FirstName", g."BirthDate", g.age, g."ScheduleID", g."ProviderName", g."StartDate",
+           g."StopDate", g."ProgramName", g.pfrom, g.pto, extract(day FROM g.pto)::int, extract(year FROM g.pfrom)::int, extract(month FROM g.pfrom)::int,
+           extract(day FROM g.pfrom)::int, extract(year FROM g.pto)::int, extract(month FROM g.pto)::int,
+           (SELECT count(DISTINCT x.fid) FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid), (SELECT count(DISTINCT x."ChildID") FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid),
+           count(*) OVER (PARTITION BY g.gid, g.fid), count(*) OVER (),
+           (SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"),
+           (SELECT t."LastName" || ', ' || t."FirstName" FROM "tlkpSpecialist" t WHERE t."SpecialistID" = "criSpecialistID"),
+           (SELECT p."ProviderName" FROM "tblProvider" p WHERE p."ProviderID" = "criProviderID"),
+           (SELECT c."ClassName" FROM "tblClassroom" c WHERE c."ClassroomID" = "criClassroomID"),
+           (SELECT p."ProgramName" FROM "tblProgram" p WHERE p."ProgramID" = "criProgramID"),
+           (SELECT p."ProgramGroup" FROM "tlkpProgramGroup" p WHERE p."ProgramGroupID" = "criProgramGroupID"), g.glabel,
+           "criChildAgeFrom", "criChildAgeTo", "criScheduleStartDateFrom", "criScheduleStartDateTo", "criScheduleStopDateFrom", "criScheduleStopDateTo",
+           "criCertStartDateFrom", "criCertStartDateTo", "criCertStopDateFrom", "criCertStopDateTo", "criEffectiveDateFrom", "criEffectiveDateTo",
+           "criEnrollmentStopDateFrom", "criEnrollmentStopDateTo", "criTerminatedChildren", "criVariable"
+    FROM g ORDER BY g.gname, g."PrimaryLastName", g."PrimaryFirstName", g."LastName", g."FirstName"
+$$;
+
+-- A family's CalWORKs stage in a month from its stage dates: 3, 2, else CAPP (0).
+CREATE OR REPLACE FUNCTION "rptaCalWORKsStage"(f "tblFamily", m timestamp) RETURNS integer
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT CASE WHEN f."Stage3Date" <= m + interval '1 month' - interval '1 day' AND coalesce(f."Stage3Stop", 'infinity') >= m THEN 3
+                WHEN f."Stage2Date" <= m + interval '1 month' - interval '1 day' AND coalesce(f."Stage2Stop", 'infinity') >= m THEN 2 ELSE 0 END
+$$;
+
+-- The month's CalWORKs payments per child by stage (box 1 Stage 2, 2 Stage 3, 3 CAPP), with the months of service
+-- in the fiscal year: the caseload report's detail rows.
+CREATE OR REPLACE FUNCTION "srptCalWORKsCaseload_DetailListing"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criIncludeChildrenOnLOA" boolean DEFAULT false, "criLimitByChildTermDate" boolean DEFAULT false,
+    "criLimitByFamilyTermDate" boolean DEFAULT false, "criRequireActiveSchedule" boolean DEFAULT false, "criDataSource" integer DEFAULT 0,
+    "criBoxes" text DEFAULT NULL)
+RETURNS TABLE ("Box" integer, "Description" text, "ContractingAgency" text, "ReportMonthYear" text, "SpecialistName" text,
+               "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text, "ProgramID" integer, "VoucherID" integer,
+               "MonthYear" text, "DayCount" bigint, "Total" numeric, "MonthsOfService" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT x.*, CASE "rptaCalWORKsStage"(f, "criStartDate") WHEN 2 THEN 1 WHEN 3 THEN 2 ELSE 3 END box, f."PrimaryLastName", f."PrimaryFirstName"
+        FROM "rptaPayments"(CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+        WHERE NOT x."Void" AND x."StartDate" BETWEEN "criStartDate" AND "criStopDate" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criIncludeChildrenOnLOA", false) OR NOT c."LOA")
+          AND (NOT coalesce("criLimitByChildTermDate", false) OR c."TermDate" IS NULL OR c."TermDate" >= "criStartDate")
+          AND (NOT coalesce("criLimitByFamilyTermDate", false) OR f."TermDate" IS NULL OR f."TermDate" >= "criStartDate")
+          AND (NOT coalesce("criRequireActiveSchedule", false) OR EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = x."ChildID"
+               AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate")))
+    SELECT l.box, CASE l.box WHEN 1 THEN 'Stage 2' WHEN 2 THEN 'Stage 3' ELSE 'CAPP' END,
+           (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1), to_char("criStartDate", 'FMMonth YYYY'),
+           (SELECT t."LastName" || ', ' || t."FirstName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
+            WHERE fs."FamilyID" = l."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           l."FamilyID", l."PrimaryLastName" || ', ' || l."PrimaryFirstName", l."ChildID", min(c."LastName" || ', ' || c."FirstName"), l."ProgramID",
+           min(l."VoucherID"), to_char("criStartDate", 'MM/YYYY'), count(DISTINCT l."StartDate"::date), sum(l."Total"),
+           (SELECT count(DISTINCT date_trunc('month', y."StartDate")) FROM "tblAPLedger" y WHERE y."ChildID" = l."ChildID" AND NOT y."Void"
+              AND y."StartDate" <= "criStopDate" AND y."StartDate" >= "criStartDate" - interval '11 months')
+    FROM l JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    WHERE coalesce("criBoxes", '') = '' OR "criBoxes" LIKE '%,' || l.box || ',%'
+    GROUP BY l.box, l."FamilyID", l."PrimaryLastName", l."PrimaryFirstName", l."ChildID", l."ProgramID"
+    ORDER BY l.box, 7, 9
+$$;
+
+-- The CalWORKs caseload report: per stage the children served in the month, the new ones (no payment in the twelve
+-- months before), the payments, and the families moved to Stage 3 in the month.
+CREATE OR REPLACE FUNCTION "srptCalWORKsCaseload"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criIncludeChildrenOnLOA" boolean DEFAULT false, "criLimitByChildTermDate" boolean DEFAULT false,
+    "criLimitByFamilyTermDate" boolean DEFAULT false, "criRequireActiveSchedule" boolean DEFAULT false, "criDataSource" integer DEFAULT 0)
+RETURNS TABLE ("ReportYear" integer, "ReportMonth" text, "Stage2ServicesCurrent" bigint, "Stage2ServicesNewCurrent" bigint,
+               "TotalStage2Payments" numeric, "TotalChildMonthsStage2" bigint, "Stage3ServicesCurrent" bigint, "Stage3ServicesNewCurrent" bigint,
+               "TotalStage3Payments" numeric, "TotalChildMonthsStage3" bigint, "CAPPServicesCurrent" bigint, "CAPPServicesNewCurrent" bigint,
+               "TotalCAPPPayments" numeric, "TotalChildMonthsCAPP" bigint, "TransferToStage3" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (SELECT * FROM "srptCalWORKsCaseload_DetailListing"("criStartDate", "criStopDate", "criDivisionID", "criIncludeChildrenOnLOA",
+                   "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criRequireActiveSchedule", "criDataSource", NULL)),
+         n AS (SELECT d.*, d."MonthsOfService" = 1 AS new FROM d)
+    SELECT extract(year FROM "criStartDate")::int, to_char("criStartDate", 'FMMonth'),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1 AND new),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 1), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 1),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2 AND new),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 2), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 2),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3 AND new),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 3), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 3),
+           (SELECT count(*) FROM "tblFamily" f WHERE f."Stage3Date" BETWEEN "criStartDate" AND "criStopDate"
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID"))
+    FROM n
+$$;
+
+-- CD-9400 monthly attendance: one row per child with the month's days (hours attended, E an excused and U an
+-- unexcused absence), the calendar of the month by week (day numbers and the children attending each day), the days
+-- enrolled and attended, the fees due and the receipts of the month.
+CREATE OR REPLACE FUNCTION "srptCD9400"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criLatchkey" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "GroupDesignation" text, "ProviderClass" text, "DailyFee" numeric,
+               "DaysOfEnrollment" bigint, "DaysOfAttendance" bigint, "SubTotalDaysOfAttendance" numeric, "GrandTotalDaysOfAttendance" numeric,
+               "TotalFeesDue" numeric, "Remarks" text,
+               "AmountReceived1" numeric, "ReceiptNumberAndDate1" text, "AmountReceived2" numeric, "ReceiptNumberAndDate2" text, "AmountReceived3" numeric, "ReceiptNumberAndDate3" text, "AmountReceived4" numeric, "ReceiptNumberAndDate4" text, "AmountReceived5" numeric, "ReceiptNumberAndDate5" text, "AmountReceived6" numeric, "ReceiptNumberAndDate6" text,
+               "Day1" text, "Day2" text, "Day3" text, "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text, "Day10" text, "Day11" text, "Day12" text, "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text, "Day19" text, "Day20" text, "Day21" text, "Day22" text, "Day23" text, "Day24" text, "Day25" text, "Day26" text, "Day27" text, "Day28" text, "Day29" text, "Day30" text, "Day31" text, "Sunday1" text, "tSunday1" bigint, "Monday1" text, "tMonday1" bigint, "Tuesday1" text, "tTuesday1" bigint, "Wednesday1" text, "tWednesday1" bigint, "Thursday1" text, "tThursday1" bigint, "Friday1" text, "tFriday1" bigint, "Saturday1" text, "tSaturday1" bigint, "Sunday2" text, "tSunday2" bigint, "Monday2" text, "tMonday2" bigint, "Tuesday2" text, "tTuesday2" bigint, "Wednesday2" text, "tWednesday2" bigint, "Thursday2" text, "tThursday2" bigint, "Friday2" text, "tFriday2" bigint, "Saturday2" text, "tSaturday2" bigint, "Sunday3" text, "tSunday3" bigint, "Monday3" text, "tMonday3" bigint, "Tuesday3" text, "tTuesday3" bigint, "Wednesday3" text, "tWednesday3" bigint, "Thursday3" text, "tThursday3" bigint, "Friday3" text, "tFriday3" bigint, "Saturday3" text, "tSaturday3" bigint, "Sunday4" text, "tSunday4" bigint, "Monday4" text, "tMonday4" bigint, "Tuesday4" text, "tTuesday4" bigint, "Wednesday4" text, "tWednesday4" bigint, "Thursday4" text, "tThursday4" bigint, "Friday4" text, "tFriday4" bigint, "Saturday4" text, "tSaturday4" bigint, "Sunday5" text, "tSunday5" bigint, "Monday5" text, "tMonday5" bigint, "Tuesday5" text, "tTuesday5" bigint, "Wednesday5" text, "tWednesday5" bigint, "Thursday5" text, "tThursday5" bigint, "Friday5" text, "tFriday5" bigint, "Saturday5" text, "tSaturday5" bigint, "Sunday6" text, "tSunday6" bigint, "Monday6" text, "tMonday6" bigint, "Tuesday6" text, "tTuesday6" bigint, "Wednesday6" text, "tWednesday6" bigint, "Thursday6" text, "tThursday6" bigint, "Friday6" text, "tFriday6" bigint, "Saturday6" text, "tSaturday6" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH a AS (SELECT x.*, CASE WHEN x."Attended" THEN rtrim(to_char(x."Hours", 'FM990.99'), '.') WHEN x."Excused" THEN 'E' ELSE 'U' END mark
+               FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID",
+                                            "criProgramGroupID", "criProgramID", CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x
+               JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+               WHERE coalesce("criAgencyOwnedCenter", 0) = 0 OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
+         r AS (SELECT rc."FamilyID", rc."AppliedAmount", rc."ReferenceNo", rc."TransactionDate",
+                      row_number() OVER (PARTITION BY rc."FamilyID" ORDER BY rc."TransactionDate", rc."CashReceiptID") n
+               FROM "tblCashReceiptResult" rc WHERE rc."TransactionDate" BETWEEN "criStartDate" AND "criStopDate")
+    SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), min(t."ProviderType"),
+           (SELECT sd."FullTimeRate" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = min(x."ScheduleID") ORDER BY sd."ScheduleDetailID" LIMIT 1),
+           count(*), sum(x."Attended"::int), sum(x."Attended"::int)::numeric, (SELECT count(*) FROM a y WHERE y."Attended")::numeric,
+           (SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = min(x."FamilyID") AND l."Total" > 0 AND NOT l."Void"
+              AND l."InvoiceDate" BETWEEN "criStartDate" AND "criStopDate"), NULL::text,
+           (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 1), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 1), (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 2), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 2), (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 3), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 3), (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 4), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 4), (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 5), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 5), (SELECT r."AppliedAmount" FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 6), (SELECT r."ReferenceNo" || ' ' || to_char(r."TransactionDate", 'MM/DD/YYYY') FROM r WHERE r."FamilyID" = min(x."FamilyID") AND r.n = 6),
+           max(CASE WHEN extract(day FROM x.d) = 1 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 2 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 3 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 4 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 5 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 6 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 7 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 8 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 9 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 10 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 11 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 12 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 13 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 14 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 15 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 16 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 17 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 18 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 19 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 20 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 21 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 22 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 23 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 24 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 25 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 26 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 27 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 28 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 29 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 30 THEN x.mark END),
+           max(CASE WHEN extract(day FROM x.d) = 31 THEN x.mark END),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 0)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 0))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 0)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 1)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 1))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 1)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 2)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 2))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 2)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 3)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 3))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 3)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 4)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 4))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 4)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 5)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 5))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 5)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 6)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 6))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 6)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 7)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 7))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 7)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 8)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 8))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 8)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 9)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 9))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 9)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 10)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 10))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 10)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 11)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 11))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 11)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 12)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 12))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 12)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 13)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 13))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 13)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 14)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 14))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 14)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 15)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 15))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 15)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 16)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 16))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 16)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 17)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 17))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 17)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 18)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 18))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 18)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 19)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 19))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 19)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 20)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 20))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 20)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 21)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 21))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 21)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 22)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 22))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 22)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 23)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 23))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 23)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 24)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 24))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 24)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 25)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 25))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 25)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 26)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 26))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 26)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 27)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 27))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 27)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 28)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 28))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 28)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 29)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 29))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 29)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 30)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 30))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 30)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 31)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 31))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 31)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 32)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 32))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 32)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 33)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 33))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 33)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 34)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 34))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 34)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 35)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 35))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 35)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 36)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 36))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 36)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 37)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 37))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 37)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 38)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 38))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 38)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 39)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 39))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 39)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 40)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 40))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 40)),
+           CASE WHEN extract(month FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 41)) = extract(month FROM "criStartDate") THEN extract(day FROM (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 41))::text END,
+           (SELECT count(DISTINCT y."ChildID") FROM a y WHERE y."Attended" AND y.d = (date_trunc('week', "criStartDate" + interval '1 day')::date - 1 + 41))
+    FROM a x JOIN "tblChild" c ON c."ChildID" = x."ChildID" JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    GROUP BY x."ChildID" ORDER BY 3, 2
+$$;
