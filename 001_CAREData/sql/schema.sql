@@ -5011,3 +5011,7 @@ CREATE TABLE "aspnet_UsersInRoles" (
     "RoleId" uuid NOT NULL,
     PRIMARY KEY ("UserId", "RoleId")
 );
+
+-- Provider payments (payment part): the check that pays a ledger row (the check register lists a check's vouchers).
+ALTER TABLE "tblAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
+ALTER TABLE "tarcAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;

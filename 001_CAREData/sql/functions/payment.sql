@@ -1,0 +1,966 @@
+-- CARE procedures as PostgreSQL functions: provider payments (ProviderPayment area: provider payment entry, fixed
+-- payment entry, the payment queue, voucher history and the check register). Names and parameters are those the
+-- code calls. Loaded by tools/db.sh after schema.sql.
+-- Terms: a payment is calculated into tblTimeSheetResult (tblFixedPaymentResult for fixed payments) for the
+-- calculating user, submitted to tblProviderPaymentQueue, and posted from there to tblAPLedger as vouchers: one
+-- BatchID a posting, one VoucherID a payee (the provider, or the family where the schedule pays the family).
+-- Rate types 1 hourly, 2 daily, 3 weekly, 4 monthly; care time 1 is full time (ValidateRMR/ValidateRateTypeUnits).
+
+-- The user may act on the division: his own, or one linked to him (SecurityValidator.CheckDivisionRights).
+CREATE OR REPLACE FUNCTION "ppUserDivision"(uid integer, div integer) RETURNS boolean
+LANGUAGE sql STABLE AS $$
+    SELECT EXISTS (SELECT 1 FROM "tlkpUser" u WHERE u."UserID" = uid AND u."DivisionID" = div)
+        OR EXISTS (SELECT 1 FROM "tlnkUserDivision" d WHERE d."UserID" = uid AND d."DivisionID" = div)
+$$;
+
+-- The child's family's division is the user's (1) or not (0); no child passes.
+CREATE OR REPLACE FUNCTION "ppChildDivision"(uid integer, child integer) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN coalesce(child, 0) = 0 THEN 1
+                WHEN EXISTS (SELECT 1 FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+                             WHERE c."ChildID" = child AND "ppUserDivision"(uid, f."DivisionID")) THEN 1 ELSE 0 END
+$$;
+
+-- Rights the user's provider restrictions give on a family: the least of those on the providers scheduled for its
+-- children (NULLs when none restricts), as SecurityValidator.CheckUserDataRestrictionRights reads them.
+CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
+    FROM "tlnkProviderSecurity" ps
+    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN
+        (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
+$$;
+
+-- The regional market rate (RMR) for the program's RMR description, the provider type, the child's age bracket, the
+-- care time and the rate type, as of a date (ValidateRMR.ReturnRMR); NULL when none is set.
+CREATE OR REPLACE FUNCTION "ppRMR"(prog integer, provtype integer, caretime integer, ratetype integer, age numeric, asof timestamp)
+RETURNS numeric LANGUAGE sql STABLE AS $$
+    SELECT r."Rate" FROM "tlkpRegionalMarketRate" r
+    JOIN "tblProgram" p ON p."ProgramID" = prog AND p."RMRDescriptionID" = r."RMRDescriptionID"
+    JOIN "tlkpAgeBracket" b ON b."AgeBracketId" = r."AgeBracketID" AND b."MinAge" <= age AND b."MaxAge" > age
+    WHERE r."ProviderTypeID" = provtype AND r."CareTimeID" = caretime AND r."RateTypeID" = ratetype AND r."EffectiveDate" <= asof
+    ORDER BY r."EffectiveDate" DESC LIMIT 1
+$$;
+
+-- Age in years (with the fraction) on a date.
+CREATE OR REPLACE FUNCTION "ppAge"(birth timestamp, asof timestamp) RETURNS numeric
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT round(((asof::date - birth::date) / 365.25)::numeric, 4)
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Provider payment entry (ProviderPaymentEntryRepository)
+------------------------------------------------------------------------------------------------------------------
+
+-- The calculation. Option 1 (provider payments): for each schedule detail of the child at the provider, month by
+-- month within the dates, the units come from the attendance (criUseAttendance) or from the schedule (its days and
+-- hours): hours for an hourly rate, days for a daily one, a fifth of the days for a weekly one, the month's share of
+-- days for a monthly one. The care time follows the hours a day (tlkpCareTime); the rate is the detail's full or
+-- part time rate, capped at the RMR (RMRCapped). The family's co-payment for the care time is taken off each unit.
+-- Other options (family fees) are the family fee part's.
+CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
+    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" boolean DEFAULT NULL,
+    "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer := 0;
+BEGIN
+    IF coalesce("criOption", 1) <> 1 THEN RETURN 0; END IF;
+    DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = "criUserID"
+        AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
+        AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID");
+    WITH det AS (
+        SELECT s."ChildID", s."ProviderID", c."FamilyID", c."BirthDate", p."ProviderTypeID", d.*,
+               coalesce(d."ProgramID", (SELECT cp."ProgramID" FROM "tlnkChildProgram" cp WHERE cp."ChildID" = s."ChildID"
+                                        ORDER BY cp."StartDate" DESC NULLS LAST LIMIT 1)) AS prog,
+               greatest("criStartDate", coalesce(s."StartDate", "criStartDate"))::date AS pstart,
+               least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date AS pstop
+        FROM "tblSchedule" s
+        JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID" AND NOT d."FixedFee"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        WHERE (coalesce("criChildID", 0) = 0 OR s."ChildID" = "criChildID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (nullif("criProviderAPID", '') IS NULL OR p."ProviderAPID" = "criProviderAPID")
+          AND (coalesce("criFamilyID", 0) = 0 OR c."FamilyID" = "criFamilyID")
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criScheduleID", 0) = 0 OR s."ScheduleID" = "criScheduleID")
+          AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
+          AND coalesce(s."StartDate", "criStartDate") <= "criStopDate" AND coalesce(s."StopDate", "criStopDate") >= "criStartDate"
+    ),
+    mon AS (   -- each month of the detail's dates
+        SELECT det.*, greatest(pstart, m::date) AS mstart, least(pstop, (m + interval '1 month - 1 day')::date) AS mstop,
+               extract(day FROM m + interval '1 month - 1 day')::numeric AS mdays
+        FROM det, generate_series(date_trunc('month', pstart), date_trunc('month', pstop), interval '1 month') m
+        WHERE pstart <= pstop
+    ),
+    cnt AS (   -- days and hours of care in the month
+        SELECT mon.*, u.days, u.hours FROM mon, LATERAL (
+            SELECT count(*)::numeric AS days, coalesce(sum(h), 0)::numeric AS hours FROM (
+                SELECT coalesce(a."TotalHours", (SELECT sum(x."Hours") FROM "tblAttendanceHistoryDetail" x
+                                                 WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID"), 0) AS h
+                FROM "tblAttendanceHistory" a
+                WHERE coalesce("criUseAttendance", false) AND a."ChildID" = mon."ChildID" AND a."ProviderID" = mon."ProviderID"
+                  AND a."AttendanceDate"::date BETWEEN mon.mstart AND mon.mstop
+                UNION ALL
+                SELECT coalesce(mon."Hours", 0) FROM generate_series(mon.mstart, mon.mstop, interval '1 day') g
+                WHERE NOT coalesce("criUseAttendance", false)
+                  AND CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = mon."ScheduleDetailID")
+                           THEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = mon."ScheduleDetailID"
+                                        AND dd."DayID" = extract(dow FROM g) + 1)
+                           ELSE extract(isodow FROM g) <= 5 END
+            ) t WHERE h > 0) u
+    ),
+    calc AS (
+        SELECT cnt.*, coalesce(cnt."RateTypeID", 2) AS rt,
+               coalesce((SELECT ct."CareTimeID" FROM "tlkpCareTime" ct
+                         WHERE coalesce(ct."HoursStart", 0) <= cnt.hours / cnt.days AND cnt.hours / cnt.days < coalesce(ct."HoursStop", 999)
+                         ORDER BY ct."CareTimeID" LIMIT 1), 1) AS ct
+        FROM cnt WHERE cnt.days > 0
+    ),
+    rated AS (
+        SELECT calc.*,
+               CASE WHEN ct = 1 THEN coalesce("FullTimeRate", "PartTimeRate") ELSE coalesce("PartTimeRate", "FullTimeRate") END AS rate,
+               CASE WHEN ct = 1 THEN coalesce("FullTimeCoPay", 0) ELSE coalesce("PartTimeCoPay", 0) END AS copay,
+               CASE rt WHEN 1 THEN hours WHEN 3 THEN round(days * 0.2, 4) WHEN 4 THEN round((mstop - mstart + 1) / mdays, 2) ELSE days END AS units,
+               "ppRMR"(prog, "ProviderTypeID", ct, rt, "ppAge"("BirthDate", mstart), mstart) AS rmr
+        FROM calc
+    ),
+    ins AS (
+        INSERT INTO "tblTimeSheetResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID",
+            "StartDate", "StopDate", "Evening", "Weekend", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total",
+            "InExcessOfMonthlyRMR", "Breakfast", "Lunch", "Snack", "Dinner", "RMRCapped", "Notes")
+        SELECT "criUserID", "FamilyID", "ChildID", prog, "ScheduleID", "ScheduleDetailID", "ProviderID", mstart, mstop, "Evening", "Weekend",
+               "PaymentTypeID", rt, ct, least(coalesce(rate, 0), coalesce(rmr, rate, 0)), units,
+               greatest(round((least(coalesce(rate, 0), coalesce(rmr, rate, 0)) - copay) * units, 2), 0),
+               false, "Breakfast", "Lunch", "Snack", "Dinner", rmr IS NOT NULL AND rate > rmr,
+               CASE WHEN copay > 0 THEN 'Family fee ' || to_char(round(copay * units, 2), 'FM999999990.00') END
+        FROM rated WHERE prog IS NOT NULL
+        RETURNING 1)
+    SELECT count(*) INTO n FROM ins;
+    RETURN n;
+END
+$$;
+
+-- The child's division for the entry's checks: 1 when the user may act on it.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ValidateDivision"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criControlNumber" text DEFAULT NULL,
+    "criScheduleOrPayment" text DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN coalesce("criChildID", 0) = 0 AND coalesce("criDivisionID", 0) <> 0
+                THEN "ppUserDivision"("criUserID", "criDivisionID")::integer
+                ELSE "ppChildDivision"("criUserID", "criChildID") END
+$$;
+
+-- Payments already queued or vouchered (not void) for the child at the provider over any of the dates: their count.
+CREATE OR REPLACE FUNCTION "ppDuplicates"(child integer, prov integer, prog integer, d1 timestamp, d2 timestamp, fixedonly boolean)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT ((SELECT count(*) FROM "tblProviderPaymentQueue" q WHERE q."ChildID" = child AND q."ProviderID" = prov
+                AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog) AND q."StartDate" <= d2 AND q."StopDate" >= d1
+                AND (NOT fixedonly OR q."ScheduleID" IS NULL))
+          + (SELECT count(*) FROM "tblAPLedger" l WHERE l."ChildID" = child AND l."ProviderID" = prov AND NOT l."Void"
+                AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog) AND l."StartDate" <= d2 AND l."StopDate" >= d1
+                AND l."Total" > 0 AND (NOT fixedonly OR l."ScheduleID" IS NULL)))::integer
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_DuplicatePayment"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT least("ppDuplicates"("criChildID", "criProviderID", "criProgramID", "criStartDate", "criStopDate", false), 255)
+$$;
+
+-- An adjustment (a negative voucher line) already stands for the child at the provider over the dates: 1, else 0.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_DuplicateAdjustment"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT (EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ChildID" = "criChildID" AND l."ProviderID" = "criProviderID"
+                    AND NOT l."Void" AND l."Total" < 0 AND l."StartDate" <= "criStopDate" AND l."StopDate" >= "criStartDate"))::integer
+$$;
+
+-- The provider's payments are held: 1, else 0.
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_OnHoldProviderSubmission"("criDivisionID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT p."HoldPayments"::integer FROM "tblProvider" p WHERE p."ProviderID" = "criProviderID"), 0)
+$$;
+
+-- Where the payment's attendance comes from: 2 when attendance is being entered (tmpAttendanceHistoryDetail), 3 when
+-- recorded attendance stands for the dates, else 1 (the schedule).
+CREATE OR REPLACE FUNCTION "DefaultPaymentSource"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID"
+                             AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate") THEN 3 ELSE 1 END
+$$;
+
+-- The calculated payments of the user for the child and provider go to the queue under the control number.
+CREATE OR REPLACE FUNCTION "sinsProviderPaymentQueue"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criControlNumber" text DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH r AS (
+        DELETE FROM "tblTimeSheetResult" t WHERE t."UserID" = "criUserID"
+            AND (coalesce("criChildID", 0) = 0 OR t."ChildID" = "criChildID")
+            AND (coalesce("criProviderID", 0) = 0 OR t."ProviderID" = "criProviderID")
+            AND (coalesce("criProgramID", 0) = 0 OR t."ProgramID" = "criProgramID")
+            AND t."StartDate" <= "criStopDate" AND t."StopDate" >= "criStartDate"
+        RETURNING t.*),
+    ins AS (
+        INSERT INTO "tblProviderPaymentQueue" ("QueueSubmissionDate", "ControlNumber", "UserID", "FamilyID", "ChildID", "ProgramID",
+            "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate",
+            "Units", "Total", "InExcessOfMonthlyRMR", "OnHold", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "Notes", "FamilySpecialistsNotes")
+        SELECT localtimestamp, "criControlNumber", r."UserID", r."FamilyID", r."ChildID", r."ProgramID", r."ScheduleID", r."ScheduleDetailID",
+               r."ProviderID", r."StartDate", r."StopDate", r."PaymentTypeID", r."RateTypeID", r."CareTimeID", r."Rate", coalesce(r."Units", 0),
+               r."Total", r."InExcessOfMonthlyRMR", false,
+               coalesce((SELECT s."PayFamily" FROM "tblSchedule" s WHERE s."ScheduleID" = r."ScheduleID"), false),
+               r."Breakfast", r."Lunch", r."Snack", r."Dinner", r."Notes", r."FamilySpecialistNotes"
+        FROM r RETURNING 1)
+    SELECT count(*)::integer FROM ins
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
+$$;
+
+-- The days of the period the payment could not cover, as ProviderPaymentEntryRepository.ValidateTimeSheetDates lists
+-- them: the schedule starting after the start date or stopping before the stop date, and the provider's held payments.
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_DatesValidation"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("DateCategory" text, "DateField" text, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT 'Start', 'Schedule start date', s."StartDate", s."StopDate" FROM "tblSchedule" s
+    WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID" AND s."StartDate" > "criStartDate" AND s."StartDate" <= "criStopDate"
+    UNION ALL
+    SELECT 'Stop', 'Schedule stop date', s."StartDate", s."StopDate" FROM "tblSchedule" s
+    WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID" AND s."StopDate" < "criStopDate" AND s."StopDate" >= "criStartDate"
+    UNION ALL
+    SELECT 'Other', 'Provider hold payments', NULL::timestamp, NULL::timestamp FROM "tblProvider" p
+    WHERE p."ProviderID" = "criProviderID" AND p."HoldPayments"
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Fixed payment entry (FixedPaymentEntryRepository)
+------------------------------------------------------------------------------------------------------------------
+
+CREATE OR REPLACE FUNCTION "sfrmFixedPaymentEntry_ValidateDivision"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criScheduleOrPayment" text DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT "ppChildDivision"("criUserID", "criChildID")
+$$;
+
+-- The child's fixed payments (tblFixedPayment) at the provider within the dates: a one-time payment (Recurrence 0)
+-- once when it starts within them, a recurring one once for each month of the dates it covers.
+CREATE OR REPLACE FUNCTION "spCalc_FixedPayments"("criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDebug" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    DELETE FROM "tblFixedPaymentResult" WHERE "UserID" = "criUserID";
+    WITH fp AS (
+        SELECT f.*, c."FamilyID",
+               coalesce(f."ProgramID", (SELECT cp."ProgramID" FROM "tlnkChildProgram" cp WHERE cp."ChildID" = f."ChildID"
+                                        ORDER BY cp."StartDate" DESC NULLS LAST LIMIT 1)) AS prog,
+               CASE WHEN f."Recurrence" = 0 THEN CASE WHEN f."StartDate" BETWEEN "criStartDate" AND "criStopDate" THEN 1 ELSE 0 END
+                    ELSE (SELECT count(*) FROM generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m
+                          WHERE f."StartDate" <= m + interval '1 month - 1 day' AND coalesce(f."StopDate", m) >= m) END AS times
+        FROM "tblFixedPayment" f JOIN "tblChild" c ON c."ChildID" = f."ChildID"
+        WHERE (coalesce("criProviderID", 0) = 0 OR f."ProviderID" = "criProviderID")
+          AND (coalesce("criChildID", 0) = 0 OR f."ChildID" = "criChildID")
+          AND f."StartDate" <= "criStopDate" AND coalesce(f."StopDate", "criStopDate") >= "criStartDate"),
+    ins AS (
+        INSERT INTO "tblFixedPaymentResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+            "PaymentTypeID", "RateTypeID", "Rate", "Units", "Total", "Recurrence")
+        SELECT "criUserID", fp."FamilyID", fp."ChildID", fp.prog, fp."ProviderID", greatest(fp."StartDate", "criStartDate"),
+               least(coalesce(fp."StopDate", "criStopDate"), "criStopDate"),
+               coalesce(fp."PaymentTypeID", (SELECT min(t."PaymentTypeID") FROM "tlkpPaymentType" t)), 4, fp."Amount", fp.times,
+               round(fp."Amount" * fp.times, 2), fp."Recurrence"
+        FROM fp WHERE fp.times > 0 AND fp.prog IS NOT NULL
+        RETURNING 1)
+    SELECT count(*) INTO n FROM ins;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFixedPaymentEntry_DuplicatePayment"("criProviderID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN "ppDuplicates"("criChildID", "criProviderID", "criProgramID", "criStartDate", "criStopDate", true) > 0 THEN 1 ELSE 0 END
+$$;
+
+-- The user's calculated fixed payments go to the queue (with no schedule: that marks a fixed payment there).
+CREATE OR REPLACE FUNCTION "spSubmit_FixedPayments"("criControlNumber" text DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH r AS (
+        DELETE FROM "tblFixedPaymentResult" t WHERE t."UserID" = "criUserID"
+            AND (coalesce("criChildID", 0) = 0 OR t."ChildID" = "criChildID")
+            AND (coalesce("criProviderID", 0) = 0 OR t."ProviderID" = "criProviderID")
+        RETURNING t.*),
+    ins AS (
+        INSERT INTO "tblProviderPaymentQueue" ("QueueSubmissionDate", "ControlNumber", "UserID", "FamilyID", "ChildID", "ProgramID",
+            "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total",
+            "InExcessOfMonthlyRMR", "OnHold", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
+        SELECT localtimestamp, "criControlNumber", r."UserID", r."FamilyID", r."ChildID", r."ProgramID", r."ProviderID", r."StartDate",
+               r."StopDate", r."PaymentTypeID", r."RateTypeID", (SELECT min(c."CareTimeID") FROM "tlkpCareTime" c), r."Rate", r."Units",
+               r."Total", false, false, false, false, false, false, false
+        FROM r RETURNING 1)
+    SELECT count(*)::integer FROM ins
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFixedPaymentEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblFixedPaymentResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFixedPaymentEntry_ClearPayments"("criProviderID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblFixedPaymentResult" t WHERE (coalesce("criProviderID", 0) = 0 OR t."ProviderID" = "criProviderID")
+                   AND (coalesce("criChildID", 0) = 0 OR t."ChildID" = "criChildID")
+                   AND t."StartDate" <= "criStopDate" AND t."StopDate" >= "criStartDate" RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- The payment queue (ProviderPaymentQueueRepository)
+------------------------------------------------------------------------------------------------------------------
+
+-- The queue rows the criteria select. 0 or empty leaves a criterion out; criPayFamily, criFixedPayments and criOnHold
+-- take 2 for all, 1 for those that pay the family / are fixed payments (no schedule) / are held, 0 for the others;
+-- criMethodOfPayment 1 providers paid by check, 2 by direct deposit.
+CREATE OR REPLACE FUNCTION "ppQueue"(div integer, cnfrom text, cnto text, svcfrom timestamp, svcto timestamp, subfrom timestamp,
+    subto timestamp, prog integer, proggroup integer, prov integer, apid text, provtype integer, meth integer, child integer,
+    fam integer, spec integer, usr integer, payfam integer, fixed integer, hold integer)
+RETURNS SETOF "tblProviderPaymentQueue" LANGUAGE sql STABLE AS $$
+    SELECT q.* FROM "tblProviderPaymentQueue" q
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (nullif(cnfrom, '') IS NULL OR q."ControlNumber" >= cnfrom) AND (nullif(cnto, '') IS NULL OR q."ControlNumber" <= cnto)
+      AND (svcfrom IS NULL OR q."StopDate" >= svcfrom) AND (svcto IS NULL OR q."StartDate" <= svcto)
+      AND (subfrom IS NULL OR q."QueueSubmissionDate" >= subfrom::date) AND (subto IS NULL OR q."QueueSubmissionDate" < subto::date + 1)
+      AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog)
+      AND (coalesce(proggroup, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramGroupID" = proggroup AND g."ProgramID" = q."ProgramID"))
+      AND (coalesce(prov, 0) = 0 OR q."ProviderID" = prov) AND (nullif(apid, '') IS NULL OR p."ProviderAPID" = apid)
+      AND (coalesce(provtype, 0) = 0 OR p."ProviderTypeID" = provtype)
+      AND (coalesce(meth, 0) = 0 OR (meth = 2) = coalesce(p."DirectDeposit", false))
+      AND (coalesce(child, 0) = 0 OR q."ChildID" = child) AND (coalesce(fam, 0) = 0 OR q."FamilyID" = fam)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" s WHERE s."FamilyID" = q."FamilyID" AND s."SpecialistID" = spec))
+      AND (coalesce(usr, 0) = 0 OR q."UserID" = usr)
+      AND (coalesce(payfam, 2) = 2 OR q."PayFamily" = (payfam = 1))
+      AND (coalesce(fixed, 2) = 2 OR (q."ScheduleID" IS NULL) = (fixed = 1))
+      AND (coalesce(hold, 2) = 2 OR q."OnHold" = (hold = 1))
+$$;
+
+-- One page of the queue (all of it when criRecordsPerPage is 0), with the totals of all the rows selected.
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueueSummary"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criMethodOfPayment" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL,
+    "criSortBy" integer DEFAULT NULL, "criVoucherDate" timestamp DEFAULT NULL, "criPageNumber" integer DEFAULT NULL,
+    "criRecordsPerPage" integer DEFAULT NULL, "criDebug" boolean DEFAULT NULL)
+RETURNS TABLE ("RecordNumbers" integer, "NumberOfRows" integer, "GrandTotal" numeric, "QueueID" integer, "DivisionID" integer,
+    "ProviderID" integer, "ChildID" integer, "StartDate" timestamp, "StopDate" timestamp, "ProgramID" integer, "UserID" integer,
+    "Total" numeric, "OnHold" boolean, "Field1" text, "Filler1" text, "Field2" text, "Filler2" text, "Field3" text, "Filler3" text,
+    "Field4" text, "Filler4" text, "Field5" text, "Filler5" text, "Field6" text, "Filler6" text, "Field7" text, "Filler7" text,
+    "mmyy" text, "Balance" text, "OnHoldDisplay" text, "TotalOnHold" numeric, "TotalBalance" numeric, "strQueueID" text, "notes" text)
+LANGUAGE sql STABLE AS $$
+    WITH q AS (
+        SELECT q.*, f."DivisionID" AS div, coalesce(p."PayeeName", p."ProviderName") AS provname,
+               c."LastName" || ', ' || c."FirstName" AS childname, pr."ProgramName", t."PaymentType", u."Logon",
+               row_number() OVER (ORDER BY CASE coalesce("criSortBy", 0) WHEN 1 THEN coalesce(p."PayeeName", p."ProviderName")
+                                                   WHEN 2 THEN c."LastName" || ', ' || c."FirstName" WHEN 4 THEN q."ControlNumber" END,
+                                          CASE WHEN "criSortBy" = 3 THEN q."StartDate" END, q."QueueID")::integer AS rn,
+               count(*) OVER ()::integer AS cnt, sum(q."Total") OVER () AS gt,
+               coalesce(sum(q."Total") FILTER (WHERE q."OnHold") OVER (), 0) AS held
+        FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo",
+                       "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
+                       "criProviderTypeID", "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID",
+                       "criPayFamily", "criFixedPayments", "criOnHold") q
+        JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+        JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID"
+        LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = q."PaymentTypeID"
+        LEFT JOIN "tlkpUser" u ON u."UserID" = q."UserID")
+    SELECT rn, cnt, gt, "QueueID", div, "ProviderID", "ChildID", "StartDate", "StopDate", "ProgramID", "UserID", "Total", "OnHold",
+           provname, '', childname, '', "ProgramName", '', to_char("StartDate", 'MM/DD/YYYY') || ' - ' || to_char("StopDate", 'MM/DD/YYYY'), '',
+           "ControlNumber", '', "PaymentType", '', "Logon", '', to_char("StartDate", 'MM/YY'),
+           to_char(CASE WHEN "OnHold" THEN 0 ELSE "Total" END, 'FM999999990.00'), CASE WHEN "OnHold" THEN 'Yes' ELSE 'No' END,
+           held, gt - held, "QueueID"::text, "Notes"
+    FROM q
+    WHERE coalesce("criRecordsPerPage", 0) <= 0
+       OR rn BETWEEN (greatest(coalesce("criPageNumber", 1), 1) - 1) * "criRecordsPerPage" + 1 AND greatest(coalesce("criPageNumber", 1), 1) * "criRecordsPerPage"
+    ORDER BY rn
+$$;
+
+-- Selected queue rows: "criSelectedItems" holds their QueueIDs, separated by commas.
+CREATE OR REPLACE FUNCTION "ppQueueIDs"(items text) RETURNS SETOF integer
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT x::integer FROM unnest(string_to_array(regexp_replace(coalesce(items, ''), '[^0-9,]', '', 'g'), ',')) x WHERE x <> ''
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_DivisionListSelected"("criSelectedItems" text DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer) LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "tblProviderPaymentQueue" q JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    WHERE q."QueueID" IN (SELECT "ppQueueIDs"("criSelectedItems"))
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_DivisionList"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer) LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
+        "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", 0, "criProviderID", "criProviderAPID",
+        "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+$$;
+
+-- Holds or releases (it turns over) the queue rows of the child, provider, program and dates.
+CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_Hold"("criProviderID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblProviderPaymentQueue" q SET "OnHold" = NOT q."OnHold"
+               WHERE q."ProviderID" = "criProviderID" AND q."ChildID" = "criChildID" AND q."ProgramID" = "criProgramID"
+                 AND q."StartDate"::date = "criStartDate"::date AND q."StopDate"::date = "criStopDate"::date
+                 AND (coalesce("criUserID", 0) = 0 OR q."UserID" = "criUserID") RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_HoldSelected"("criSelectedItems" text DEFAULT NULL, "criHold" boolean DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblProviderPaymentQueue" SET "OnHold" = coalesce("criHold", true)
+               WHERE "QueueID" IN (SELECT "ppQueueIDs"("criSelectedItems")) RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_HoldAll"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
+    "crimethodOfPayment" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
+    "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
+    "criVoucherDate" timestamp DEFAULT NULL, "criHold" boolean DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblProviderPaymentQueue" SET "OnHold" = coalesce("criHold", true) WHERE "QueueID" IN (
+                   SELECT q."QueueID" FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
+                       "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", 0, "criProviderID", "criProviderAPID",
+                       "criProviderTypeID", "crimethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+                       "criFixedPayments", "criOnHold") q) RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "sdelProviderPaymentQueue"("criProviderID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criDeleteUserID" integer DEFAULT NULL, "criID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblProviderPaymentQueue" q
+               WHERE CASE WHEN coalesce("criID", 0) > 0 THEN q."QueueID" = "criID"
+                          ELSE q."ProviderID" = "criProviderID" AND q."ChildID" = "criChildID" AND q."ProgramID" = "criProgramID"
+                               AND q."StartDate"::date = "criStartDate"::date AND q."StopDate"::date = "criStopDate"::date
+                               AND (coalesce("criUserID", 0) = 0 OR q."UserID" = "criUserID") END RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+CREATE OR REPLACE FUNCTION "sdelProviderPaymentQueue_Selected"("criSelectedItems" text DEFAULT NULL, "criDeleteUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblProviderPaymentQueue" WHERE "QueueID" IN (SELECT "ppQueueIDs"("criSelectedItems")) RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+-- Queue rows (of those selected) that repeat a payment already queued or vouchered for the child at the provider.
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueue_DuplicatePayment"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
+    "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
+    "criVoucherDate" timestamp DEFAULT NULL) RETURNS TABLE ("Duplicates" smallint)
+LANGUAGE sql STABLE AS $$
+    SELECT least(count(*), 255)::smallint FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criStartDate",
+        "criStopDate", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
+        "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+    WHERE "ppDuplicates"(q."ChildID", q."ProviderID", q."ProgramID", q."StartDate", q."StopDate", false) > 1
+$$;
+
+-- Marks the selected rows as being processed by the user (those no one else holds).
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueue_AddLock"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
+    "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
+    "criVoucherDate" timestamp DEFAULT NULL, "criCurrentUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblProviderPaymentQueue" SET "LockedUserID" = "criCurrentUserID" WHERE "LockedUserID" IS NULL AND "QueueID" IN (
+                   SELECT q."QueueID" FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
+                       "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID",
+                       "criProviderAPID", "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+                       "criFixedPayments", "criOnHold") q) RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The selected rows another user is processing: their count.
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueue_CheckLock"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
+    "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
+    "criVoucherDate" timestamp DEFAULT NULL, "criCurrentUserID" integer DEFAULT NULL) RETURNS TABLE ("Locked" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
+        "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID",
+        "criProviderAPID", "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+        "criFixedPayments", "criOnHold") q
+    WHERE q."LockedUserID" IS NOT NULL AND q."LockedUserID" <> "criCurrentUserID"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueue_ReleaseLock"("criCurrentUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblProviderPaymentQueue" SET "LockedUserID" = NULL WHERE "LockedUserID" = "criCurrentUserID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- Posts the selected queue rows that are not held (nor processed by another user) to the ledger as one batch dated
+-- criVoucherDate: one voucher a payee (the provider, or the family where the payment goes to the family).
+CREATE OR REPLACE FUNCTION "sinsAPLedger"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
+    "crimethodOfPayment" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
+    "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
+    "criVoucherDate" timestamp DEFAULT NULL, "criPostUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    batch integer;
+    voucher integer;
+    payee record;
+    n integer := 0;
+    k integer;
+BEGIN
+    CREATE TEMP TABLE IF NOT EXISTS pp_post (LIKE "tblProviderPaymentQueue") ON COMMIT DROP;
+    DELETE FROM pp_post;
+    INSERT INTO pp_post SELECT q.* FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
+        "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", 0, "criProviderID", "criProviderAPID",
+        "criProviderTypeID", "crimethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+        "criFixedPayments", "criOnHold") q
+    WHERE NOT q."OnHold" AND (q."LockedUserID" IS NULL OR q."LockedUserID" = "criPostUserID");
+    IF NOT EXISTS (SELECT 1 FROM pp_post) THEN RETURN 0; END IF;
+    SELECT "ID" INTO batch FROM "spGetNextID"('BatchID');
+    FOR payee IN SELECT DISTINCT p."ProviderID", p."PayFamily", CASE WHEN p."PayFamily" THEN p."FamilyID" END AS fam
+                 FROM pp_post p ORDER BY 1, 2, 3 LOOP
+        SELECT "ID" INTO voucher FROM "spGetNextID"('VoucherID');
+        INSERT INTO "tblAPLedger" ("LedgerDate", "QueueSubmissionDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID",
+            "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID",
+            "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily",
+            "Breakfast", "Lunch", "Snack", "Dinner", "Notes")
+        SELECT coalesce("criVoucherDate", localtimestamp), q."QueueSubmissionDate", q."ControlNumber", batch, voucher, q."FamilyID", q."ChildID",
+               q."ProgramID", q."ScheduleID", q."ScheduleDetailID", q."ProviderID", q."StartDate", q."StopDate", q."PaymentTypeID", q."RateTypeID",
+               q."CareTimeID", q."Rate", q."Units", q."Total", q."InExcessOfMonthlyRMR", q."UserID", false, false, false, q."PayFamily"::integer,
+               q."Breakfast", q."Lunch", q."Snack", q."Dinner", q."Notes"
+        FROM pp_post q WHERE q."ProviderID" = payee."ProviderID" AND q."PayFamily" = payee."PayFamily"
+                         AND (NOT payee."PayFamily" OR q."FamilyID" = payee.fam);
+        GET DIAGNOSTICS k = ROW_COUNT;
+        n := n + k;
+    END LOOP;
+    DELETE FROM "tblProviderPaymentQueue" WHERE "QueueID" IN (SELECT "QueueID" FROM pp_post);
+    RETURN n;
+END
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Voucher history (ProviderPaymentHistoryRepository) and the check register (CheckRepository)
+------------------------------------------------------------------------------------------------------------------
+
+-- The ledger: criDataSource 1 the current one (tblAPLedger), 2 the archive (tarcAPLedger).
+CREATE OR REPLACE VIEW "vppAPLedger" AS
+    SELECT 1 AS "DataSource", l.* FROM "tblAPLedger" l UNION ALL SELECT 2, a.* FROM "tarcAPLedger" a;
+
+-- The ledger rows the history criteria select. 0 or empty leaves a criterion out; criVoid, criExport,
+-- criDirectDepositExport and criPrintedCheck take 1 for those that are void / exported / printed on a check, 2 for
+-- those that are not; criPayFamily and criFixedPayments 2 for all, 1 for those paying the family / fixed payments,
+-- 0 for the others; criProviderCategory 1 providers, 2 vendors; criMethodOfPayment 1 check, 2 direct deposit.
+CREATE OR REPLACE FUNCTION "ppLedger"(div integer, bfrom integer, bto integer, cnfrom text, cnto text, vfrom integer, vto integer,
+    fam integer, child integer, prog integer, sched integer, prov integer, apid text, cat integer, meth integer, spec integer,
+    svcfrom timestamp, svcto timestamp, vdfrom timestamp, vdto timestamp, isvoid integer, exported integer, ddexport integer,
+    usr integer, payfam integer, fixed integer, bank integer, chkfrom integer, chkto integer, printed integer, warrant text, ds integer)
+RETURNS SETOF "vppAPLedger" LANGUAGE sql STABLE AS $$
+    SELECT l.* FROM "vppAPLedger" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblCheck" k ON k."CheckID" = l."CheckID"
+    WHERE l."DataSource" = CASE WHEN ds = 2 THEN 2 ELSE 1 END
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(bfrom, 0) = 0 OR l."BatchID" >= bfrom) AND (coalesce(bto, 0) = 0 OR l."BatchID" <= bto)
+      AND (nullif(cnfrom, '') IS NULL OR l."ControlNumber" >= cnfrom) AND (nullif(cnto, '') IS NULL OR l."ControlNumber" <= cnto)
+      AND (coalesce(vfrom, 0) = 0 OR l."VoucherID" >= vfrom) AND (coalesce(vto, 0) = 0 OR l."VoucherID" <= vto)
+      AND (coalesce(fam, 0) = 0 OR l."FamilyID" = fam) AND (coalesce(child, 0) = 0 OR l."ChildID" = child)
+      AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog) AND (coalesce(sched, 0) = 0 OR l."ScheduleID" = sched)
+      AND (coalesce(prov, 0) = 0 OR l."ProviderID" = prov) AND (nullif(apid, '') IS NULL OR p."ProviderAPID" = apid)
+      AND (coalesce(cat, 0) = 0 OR (cat = 1) = (p."ProviderCategory" IN (0, 1)))
+      AND (coalesce(meth, 0) = 0 OR (meth = 2) = coalesce(p."DirectDeposit", false))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" s WHERE s."FamilyID" = l."FamilyID" AND s."SpecialistID" = spec))
+      AND (svcfrom IS NULL OR l."StopDate" >= svcfrom) AND (svcto IS NULL OR l."StartDate" <= svcto)
+      AND (vdfrom IS NULL OR l."LedgerDate" >= vdfrom::date) AND (vdto IS NULL OR l."LedgerDate" < vdto::date + 1)
+      AND (coalesce(isvoid, 0) = 0 OR l."Void" = (isvoid = 1))
+      AND (coalesce(exported, 0) = 0 OR l."Exported" = (exported = 1))
+      AND (coalesce(ddexport, 0) = 0 OR l."DirectDepositExport" = (ddexport = 1))
+      AND (coalesce(usr, 0) = 0 OR l."UserID" = usr)
+      AND (coalesce(payfam, 2) = 2 OR (l."PayFamily" = 1) = (payfam = 1))
+      AND (coalesce(fixed, 2) = 2 OR (l."ScheduleID" IS NULL) = (fixed = 1))
+      AND (coalesce(bank, 0) = 0 OR k."BankAccountID" = bank)
+      AND (coalesce(chkfrom, 0) = 0 OR k."CheckNumber" >= chkfrom) AND (coalesce(chkto, 0) = 0 OR k."CheckNumber" <= chkto)
+      AND (coalesce(printed, 0) = 0 OR (l."CheckID" IS NOT NULL) = (printed = 1))
+      AND (nullif(warrant, '') IS NULL OR l."WarrantNumber" = warrant)
+$$;
+
+-- The payee of a ledger row: the family's primary parent where the payment goes to the family, else the provider.
+CREATE OR REPLACE FUNCTION "ppPayee"(payfam integer, fam integer, prov integer) RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN payfam = 1 THEN (SELECT f."PrimaryFirstName" || ' ' || f."PrimaryLastName" FROM "tblFamily" f WHERE f."FamilyID" = fam)
+                ELSE (SELECT coalesce(p."PayeeName", p."ProviderName") FROM "tblProvider" p WHERE p."ProviderID" = prov) END
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistorySummary"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL,
+    "criBatchIDTo" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderCategory" integer DEFAULT NULL,
+    "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL,
+    "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL,
+    "criPrintedCheck" integer DEFAULT NULL, "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criSortBy" integer DEFAULT NULL, "criPageNumber" integer DEFAULT NULL, "criRecordsPerPage" integer DEFAULT NULL)
+RETURNS TABLE ("BatchID" integer, "VoucherID" integer, "UserID" integer, "Field1" text, "Filler1" text, "Field2" text, "Filler2" text,
+    "Field3" text, "Filler3" text, "Field4" text, "Filler4" text, "Field5" text, "Filler5" text, "Field6" text, "Filler6" text,
+    "Field7" text, "Filler7" text, "MonthYear" text, "Void" text, "Exported" text, "RecordNumbers" integer, "NumberOfRows" integer,
+    "LedgerID" integer, "FixedFiler" text, "Total" numeric, "Credit" numeric, "Debit" numeric, "GrandTotal" numeric, "Notes" text,
+    "SortControlNumber" text, "SortLogon" text, "SortPayFamilyOrProvider" text, "SortProviderType" text, "SortSpecialistID" integer,
+    "SortProgramID" integer, "SortLedgerDate" timestamp, "SortDivision" text, "SortProviderAPID" text, "SortProviderID" integer,
+    "SortProviderName" text, "SortChildID" integer, "SortChildName" text, "SortFamilyID" integer, "SortFamilyName" text,
+    "SortMonth" integer, "SortYear" integer)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID") AS payee, c."LastName" || ', ' || c."FirstName" AS childname,
+               pr."ProgramName", t."PaymentType", u."Logon", k."CheckNumber", pt."ProviderType", d."Division", p."ProviderAPID", p."ProviderName",
+               f."PrimaryLastName" || ', ' || f."PrimaryFirstName" AS famname,
+               (SELECT min(s."SpecialistID") FROM "tlnkFamilySpecialist" s WHERE s."FamilyID" = l."FamilyID" AND s."PrimarySpecialist") AS spec
+        FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+                        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+                        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo",
+                        "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID",
+                        "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck",
+                        "criWarrantNumber", "criDataSource") l
+        JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+        LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+        LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
+        LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = l."PaymentTypeID"
+        LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+        LEFT JOIN "tblCheck" k ON k."CheckID" = l."CheckID"),
+    n AS (
+        SELECT l.*, row_number() OVER (ORDER BY CASE coalesce("criSortBy", 0) WHEN 1 THEN l.payee WHEN 2 THEN l.childname
+                                                    WHEN 4 THEN l."ControlNumber" END, l."BatchID", l."VoucherID", l."LedgerID")::integer AS rn,
+               count(*) OVER ()::integer AS cnt, sum(l."Total") OVER () AS gt,
+               coalesce(sum(l."Total") FILTER (WHERE l."Total" < 0) OVER (), 0) AS credit,
+               coalesce(sum(l."Total") FILTER (WHERE l."Total" >= 0) OVER (), 0) AS debit
+        FROM l)
+    SELECT "BatchID", "VoucherID", "UserID", payee, '', childname, '', "ProgramName", '',
+           to_char("StartDate", 'MM/DD/YYYY') || ' - ' || to_char("StopDate", 'MM/DD/YYYY'), '', "ControlNumber", '', "CheckNumber"::text, '',
+           "PaymentType", '', to_char("StartDate", 'MM/YYYY'), CASE WHEN "Void" THEN 'Yes' ELSE 'No' END,
+           CASE WHEN "Exported" THEN 'Yes' ELSE 'No' END, rn, cnt, "LedgerID", CASE WHEN "ScheduleID" IS NULL THEN 'Fixed' ELSE '' END,
+           "Total", credit, debit, gt, "Notes", "ControlNumber", "Logon", CASE WHEN "PayFamily" = 1 THEN 'Family' ELSE 'Provider' END,
+           "ProviderType", spec, "ProgramID", "LedgerDate", "Division", "ProviderAPID", "ProviderID", "ProviderName", "ChildID", childname,
+           "FamilyID", famname, extract(month FROM "StartDate")::integer, extract(year FROM "StartDate")::integer
+    FROM n
+    WHERE coalesce("criRecordsPerPage", 0) <= 0
+       OR rn BETWEEN (greatest(coalesce("criPageNumber", 1), 1) - 1) * "criRecordsPerPage" + 1 AND greatest(coalesce("criPageNumber", 1), 1) * "criRecordsPerPage"
+    ORDER BY rn
+$$;
+
+-- The divisions of the ledger rows the history criteria select (taking the same parameters as the export).
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_DivisionList"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer) LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+$$;
+
+-- 1 when a payment the criteria select (not void) has been exported already, else 0.
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_Exported"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("Exported" integer) LANGUAGE sql STABLE AS $$
+    SELECT (EXISTS (SELECT 1 FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE NOT l."Void" AND l."Exported"))::integer
+$$;
+
+-- The export: one line a voucher (not void) the criteria select, with its date, payee, amount and address.
+CREATE OR REPLACE FUNCTION "spVoucherExport"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("VoucherID" integer, "Date" timestamp, "Payee" text, "Payment" numeric, "Street" text, "City" text, "State" text,
+    "ZipCode" text, "Memo" text, "Category" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."VoucherID", coalesce("criInvoiceDate", max(l."LedgerDate")), "ppPayee"(l."PayFamily", max(l."FamilyID"), l."ProviderID"),
+           sum(l."Total"), coalesce(p."MailAddress1", p."Address1"), coalesce(p."MailCity", p."City"), coalesce(p."MailState", p."State"),
+           coalesce(p."MailZipCode", p."ZipCode"), l."VoucherID"::text, coalesce(p."ProviderAPID", '')
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    WHERE NOT l."Void"
+    GROUP BY l."BatchID", l."VoucherID", l."PayFamily", l."ProviderID", p."ProviderID"
+    ORDER BY l."BatchID", l."VoucherID"
+$$;
+
+-- Marks the payments the criteria select (not void) exported.
+CREATE OR REPLACE FUNCTION "supdAPLedger_Exported"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criExportUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblAPLedger" SET "Exported" = true, "ExportDate" = localtimestamp
+               WHERE coalesce("criDataSource", 1) <> 2 AND NOT "Void" AND "LedgerID" IN (SELECT l."LedgerID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l) RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The file the export is written to: the setup option DefaultExportFile (a path on this machine).
+CREATE OR REPLACE FUNCTION "GetDefaultExportFile"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL, "criVoucherDateFrom" timestamp DEFAULT NULL, "criVoucherDateTo" timestamp DEFAULT NULL,
+    "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL, "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("ExportFile" text) LANGUAGE sql STABLE AS $$
+    SELECT o."OptionValue" FROM "tlkpOption" o WHERE lower(o."OptionName") = 'defaultexportfile' ORDER BY o."OptionID" LIMIT 1
+$$;
+
+-- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
+-- option voids whole batches or vouchers).
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
+    "criVoid" boolean DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblAPLedger" SET "Void" = coalesce("criVoid", true)
+               WHERE coalesce("criDataSource", 1) <> 2 AND (coalesce("criBatchID", 0) <> 0 OR coalesce("criVoucherID", 0) <> 0)
+                 AND (coalesce("criBatchID", 0) = 0 OR "BatchID" = "criBatchID")
+                 AND (coalesce("criVoucherID", 0) = 0 OR "VoucherID" = "criVoucherID") RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPaymentDivisionList"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
+    "criDataSource" integer DEFAULT NULL) RETURNS TABLE ("DivisionID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "vppAPLedger" l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE l."DataSource" = CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END
+      AND (coalesce("criBatchID", 0) = 0 OR l."BatchID" = "criBatchID") AND (coalesce("criVoucherID", 0) = 0 OR l."VoucherID" = "criVoucherID")
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_BatchIDList"("criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("BatchID" integer, "BatchTotal" text) LANGUAGE sql STABLE AS $$
+    SELECT l."BatchID", to_char(sum(l."Total"), 'FM999999990.00') FROM "vppAPLedger" l
+    WHERE l."DataSource" = CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END GROUP BY l."BatchID" ORDER BY l."BatchID" DESC
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_VoucherIDList"("criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criDataSource" integer DEFAULT NULL) RETURNS TABLE ("VoucherID" integer, "VoucherTotal" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."VoucherID", to_char(sum(l."Total"), 'FM999999990.00') FROM "vppAPLedger" l
+    WHERE l."DataSource" = CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END
+      AND (coalesce("criBatchIDFrom", 0) = 0 OR l."BatchID" >= "criBatchIDFrom") AND (coalesce("criBatchIDTo", 0) = 0 OR l."BatchID" <= "criBatchIDTo")
+    GROUP BY l."VoucherID" ORDER BY l."VoucherID"
+$$;
+
+-- The checks: criVoid and criReconciled take 1 for those that are void / reconciled, 2 for those that are not.
+CREATE OR REPLACE FUNCTION "ppChecks"(cfrom integer, cto integer, bank integer, dfrom timestamp, dto timestamp, pfrom timestamp,
+    pto timestamp, prov integer, isvoid integer, rec integer, ds integer)
+RETURNS TABLE ("CheckID" integer, "CheckNumber" integer, "BankAccountID" integer, "BankAccountCode" text, "PayeeName" text,
+    "CheckDate" timestamp, "CheckPrintedDate" timestamp, "Void" boolean, "Reconciled" boolean, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT k."CheckID", k."CheckNumber", coalesce(k."BankAccountID", 0), coalesce(b."BankAccountCode", ''),
+           coalesce((SELECT "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID") FROM "vppAPLedger" l WHERE l."CheckID" = k."CheckID" LIMIT 1), ''),
+           k."CheckDate", k."CheckPrintedDate", k."Void", k."Reconciled",
+           coalesce((SELECT sum(l."Total") FROM "vppAPLedger" l WHERE l."CheckID" = k."CheckID"), 0)
+    FROM "tblCheck" k LEFT JOIN "tlkpBankAccount" b ON b."BankAccountID" = k."BankAccountID"
+    WHERE (coalesce(cfrom, 0) = 0 OR k."CheckNumber" >= cfrom) AND (coalesce(cto, 0) = 0 OR k."CheckNumber" <= cto)
+      AND (coalesce(bank, 0) = 0 OR k."BankAccountID" = bank)
+      AND (dfrom IS NULL OR k."CheckDate" >= dfrom::date) AND (dto IS NULL OR k."CheckDate" < dto::date + 1)
+      AND (pfrom IS NULL OR k."CheckPrintedDate" >= pfrom::date) AND (pto IS NULL OR k."CheckPrintedDate" < pto::date + 1)
+      AND (coalesce(prov, 0) = 0 OR EXISTS (SELECT 1 FROM "vppAPLedger" l WHERE l."CheckID" = k."CheckID" AND l."ProviderID" = prov))
+      AND (coalesce(isvoid, 0) = 0 OR k."Void" = (isvoid = 1)) AND (coalesce(rec, 0) = 0 OR k."Reconciled" = (rec = 1))
+      AND (coalesce(ds, 0) = 0 OR EXISTS (SELECT 1 FROM "vppAPLedger" l WHERE l."CheckID" = k."CheckID"
+                                          AND l."DataSource" = CASE WHEN ds = 2 THEN 2 ELSE 1 END)
+           OR NOT EXISTS (SELECT 1 FROM "vppAPLedger" l WHERE l."CheckID" = k."CheckID"))
+$$;
+
+CREATE OR REPLACE FUNCTION "CheckRegisterList"("criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckDateStart" timestamp DEFAULT NULL, "criCheckDateStop" timestamp DEFAULT NULL,
+    "criPrintedDateStart" timestamp DEFAULT NULL, "criPrintedDateStop" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criVoid" integer DEFAULT NULL, "criReconciled" integer DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("CheckID" integer, "CheckNumber" integer, "BankAccountID" integer, "BankAccountCode" text, "PayeeName" text,
+    "CheckDate" timestamp, "CheckPrintedDate" timestamp, "Void" text, "Reconciled" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT c."CheckID", c."CheckNumber", c."BankAccountID", c."BankAccountCode", c."PayeeName", c."CheckDate", c."CheckPrintedDate",
+           CASE WHEN c."Void" THEN 'Yes' ELSE 'No' END, CASE WHEN c."Reconciled" THEN 'Yes' ELSE 'No' END, c."Total"
+    FROM "ppChecks"("criCheckNumberFrom", "criCheckNumberTo", "criBankAccountID", "criCheckDateStart", "criCheckDateStop",
+                    "criPrintedDateStart", "criPrintedDateStop", "criProviderID", "criVoid", "criReconciled", "criDataSource") c
+    ORDER BY c."BankAccountCode", c."CheckNumber"
+$$;
+
+-- The totals of the checks listed: reconciled, not reconciled (void checks left out of both) and all.
+CREATE OR REPLACE FUNCTION "CheckRegisterListTotals"("criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckDateStart" timestamp DEFAULT NULL, "criCheckDateStop" timestamp DEFAULT NULL,
+    "criPrintedDateStart" timestamp DEFAULT NULL, "criPrintedDateStop" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criVoid" integer DEFAULT NULL, "criReconciled" integer DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("ReconciledTotal" numeric, "NonReconciledTotal" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(c."Total") FILTER (WHERE c."Reconciled" AND NOT c."Void"), 0),
+           coalesce(sum(c."Total") FILTER (WHERE NOT c."Reconciled" AND NOT c."Void"), 0),
+           coalesce(sum(c."Total") FILTER (WHERE NOT c."Void"), 0)
+    FROM "ppChecks"("criCheckNumberFrom", "criCheckNumberTo", "criBankAccountID", "criCheckDateStart", "criCheckDateStop",
+                    "criPrintedDateStart", "criPrintedDateStop", "criProviderID", "criVoid", "criReconciled", "criDataSource") c
+$$;
+
+CREATE OR REPLACE FUNCTION "CheckRegisterVoid"("criCheckID" integer DEFAULT NULL, "criDataSource" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblCheck" SET "Void" = true, "VoidDate" = localtimestamp WHERE "CheckID" = "criCheckID" AND NOT "Void" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "CheckRegisterReconcile"("criCheckID" integer DEFAULT NULL, "criReconcile" boolean DEFAULT NULL,
+    "criDataSource" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblCheck" SET "Reconciled" = coalesce("criReconcile", true) WHERE "CheckID" = "criCheckID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The vouchers a check pays, a line each child and month.
+CREATE OR REPLACE FUNCTION "CheckRegisterDetailList"("criCheckID" integer DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("BatchID" integer, "Division" text, "VoucherID" integer, "ProviderID" integer, "ChildID" integer, "FamilyID" integer,
+    "PaymentMonth" text, "VoucherVoid" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."BatchID", d."Division", l."VoucherID", l."ProviderID", coalesce(l."ChildID", 0), coalesce(l."FamilyID", 0),
+           to_char(l."StartDate", 'MM/YYYY'), CASE WHEN bool_or(l."Void") THEN 'Yes' ELSE 'No' END, sum(l."Total")
+    FROM "vppAPLedger" l LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID" LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+    WHERE l."CheckID" = "criCheckID"
+    GROUP BY l."BatchID", d."Division", l."VoucherID", l."ProviderID", l."ChildID", l."FamilyID", to_char(l."StartDate", 'MM/YYYY')
+    ORDER BY l."BatchID", l."VoucherID", 7
+$$;
+
+-- Deletes the checks numbered from cristartNum to cristopNum; their payments are unpaid again.
+CREATE OR REPLACE FUNCTION "sdelChecks"("cristartNum" integer DEFAULT NULL, "cristopNum" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    UPDATE "tblAPLedger" SET "CheckID" = NULL WHERE "CheckID" IN
+        (SELECT "CheckID" FROM "tblCheck" WHERE "CheckNumber" BETWEEN coalesce("cristartNum", 0) AND coalesce("cristopNum", "cristartNum"));
+    DELETE FROM "tblCheck" WHERE "CheckNumber" BETWEEN coalesce("cristartNum", 0) AND coalesce("cristopNum", "cristartNum");
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;

@@ -1,0 +1,28 @@
+<%@ Page Title="Provider Payment Entry" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Provider Payment Entry</h2>
+    <% If ViewData("RequiredFieldsEntered") = True Then %>
+    <p class="notice">Submitted under control number <%= Html.Encode(ViewData("ControlNumber")) %>.</p>
+    <% End If %>
+    <% Dim fields = Sub() %>
+        <input type="hidden" name="View" value="<%= ViewData("View") %>" />
+        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" /></label>
+        <label>Provider ID <input type="text" name="ProviderID" /></label>
+        <label>Start date <input type="text" name="StartDate" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
+        <label>Stop date <input type="text" name="StopDate" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+    <% End Sub %>
+    <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields() %><input type="submit" value="Show payments" /></form>
+    <form method="post" action="<%= Url.Action("CalculatePayment") %>">
+        <% fields() %>
+        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="3"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
+        <input type="submit" value="Calculate" />
+    </form>
+    <form method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
+    <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>">
+        <% fields() %>
+        <label>Control number <input type="text" name="ControlNumber" /></label>
+        <label>Notes <input type="text" name="Notes" /></label>
+        <input type="submit" value="Submit" />
+    </form>
+    <p><%= Html.ActionLink("Clear", "Clear") %> | <%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
+</asp:Content>

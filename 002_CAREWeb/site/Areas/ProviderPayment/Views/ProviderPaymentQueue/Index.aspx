@@ -1,0 +1,52 @@
+<%@ Page Title="Provider Payment Queue" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Provider Payment Queue</h2>
+    <% If ViewData("QueueLocked") = 1 Then %>
+    <p>The queue is locked by <%= Html.Encode(ViewData("WhoLocked")) %>.</p>
+    <% End If %>
+    <form method="post" action="<%= Url.Action("AddPPQLock") %>"><input type="submit" value="Lock queue" /></form>
+    <form method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form>
+    <% Dim criteria = Sub(withVoucherDate As Boolean) %>
+        <p>
+            <label>Division <input type="text" name="divisionID" value="0" /></label>
+            <label>Control number from <input type="text" name="controlNumberFrom" /></label>
+            <label>to <input type="text" name="controlNumberTo" /></label>
+            <label>Month <input type="text" name="month" /></label>
+            <label>Year <input type="text" name="year" /></label>
+            <label>Submitted from <input type="text" name="dateSubmittedFrom" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
+            <label>to <input type="text" name="dateSubmittedTo" value="<%= Date.Today.ToShortDateString() %>" /></label>
+            <label>Program <input type="text" name="programID" /></label>
+            <label>Program group <input type="text" name="programGroupID" /></label>
+            <label>Provider <input type="text" name="providerID_criteria" /></label>
+            <label>Provider AP ID <input type="text" name="providerAPID" /></label>
+            <label>Provider type <input type="text" name="providerTypeID" /></label>
+            <label>Method of payment <select name="methodOfPayment"><option value="0">All</option><option value="1">Check</option><option value="2">Direct deposit</option></select></label>
+            <label>Child <input type="text" name="childID" /></label>
+            <label>Family <input type="text" name="familyID" /></label>
+            <label>Specialist <input type="text" name="specialistID" /></label>
+            <label>Submitted by (user) <input type="text" name="userID" /></label>
+            <label>Pay to <select name="payFamily"><option value="2">All</option><option value="0">Provider</option><option value="1">Family</option></select></label>
+            <label>On hold <select name="onHold"><option value="2">All</option><option value="1">On hold</option><option value="0">Not on hold</option></select></label>
+            <label>Fixed payments <select name="fixedPayments"><option value="2">All</option><option value="1">Only</option><option value="0">None</option></select></label>
+            <label>Sort by <select name="sortBy"><option value="0">Queue</option><option value="1">Provider</option><option value="2">Child</option><option value="3">Service date</option><option value="4">Control number</option></select></label>
+            <% If withVoucherDate Then %>
+            <label>Voucher date <input type="text" name="voucherDate" value="<%= CDate(ViewData("VoucherDate")).ToShortDateString() %>" /></label>
+            <% End If %>
+        </p>
+    <% End Sub %>
+    <h3>Review</h3>
+    <form method="get" action="<%= Url.Action("ShowDetail") %>">
+        <% criteria(False) %>
+        <input type="submit" value="Show" />
+    </form>
+    <h3>Check for duplicates and post to vouchers</h3>
+    <form method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
+        <% criteria(True) %>
+        <input type="submit" value="Check duplicates" />
+    </form>
+    <form method="post" action="<%= Url.Action("Post") %>">
+        <% criteria(True) %>
+        <input type="submit" value="Post" />
+    </form>
+    <p><%= Html.ActionLink("Print pre-voucher report", "ShowCriteriaForm") %></p>
+</asp:Content>

@@ -1,0 +1,13 @@
+<%@ Page Title="Pre-voucher report" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Pre-voucher report</h2>
+    <form method="post" action="<%= Url.Action("DisplayReport", "PreVoucherReport", New With {.Area = "Reports"}) %>">
+        <input type="hidden" name="ReportFormat" value="<%= Html.AttributeEncode(ViewData("ReportFormatOption")) %>" />
+        <label>Division <input type="text" name="DivisionID" value="0" /></label>
+        <label>Submitted from <input type="text" name="DateSubmittedFrom" /></label>
+        <label>to <input type="text" name="DateSubmittedTo" /></label>
+        <label>Provider <input type="text" name="ProviderID" /></label>
+        <label>Child <input type="text" name="ChildID" /></label>
+        <input type="submit" value="Print" />
+    </form>
+</asp:Content>

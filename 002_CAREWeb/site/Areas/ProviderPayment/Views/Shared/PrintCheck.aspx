@@ -1,0 +1,19 @@
+<%@ Page Title="Print checks" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Print checks</h2>
+    <form method="post" action="<%= Url.Action("PrintCheckReport", "VoucherReport", New With {.Area = "Reports"}) %>">
+        <label>Division <input type="text" name="DivisionID" value="0" /></label>
+        <label>Batch from <input type="text" name="BatchIDFrom" /></label> <label>to <input type="text" name="BatchIDTo" /></label>
+        <label>Voucher from <input type="text" name="VoucherIDFrom" /></label> <label>to <input type="text" name="VoucherIDTo" /></label>
+        <label>Provider <input type="text" name="ProviderID" /></label>
+        <label>Bank account <input type="text" name="CheckBankAccountID" /></label>
+        <label>Starting check number <input type="text" name="StartingCheckNumber" /></label>
+        <label>Check date <input type="text" name="CheckDate" value="<%= CDate(ViewData("CheckDate")).ToShortDateString() %>" /></label>
+        <label>Run <select name="CheckRun"><% For Each run In CType(ViewData("CheckRun"), Dictionary(Of Integer, String)) %>
+            <option value="<%= If(run.Key = 1, "True", "False") %>"><%= Html.Encode(run.Value) %></option><% Next %></select></label>
+        <label><input type="checkbox" name="IncludePreviouslyPrintedChecks" value="true" /> Include previously printed checks</label>
+        <label>Address <select name="Address"><option value="1">Mailing</option><option value="2">Physical</option></select></label>
+        <input type="submit" value="Print" />
+    </form>
+    <p><%= Html.ActionLink("Next check number", "NextCheckNumber") %></p>
+</asp:Content>
