@@ -32,14 +32,17 @@ LANGUAGE sql STABLE AS $$
         (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
 $$;
 
--- The regional market rate (RMR) for the program's RMR description, the provider type, the child's age bracket, the
--- care time and the rate type, as of a date (ValidateRMR.ReturnRMR); NULL when none is set.
-CREATE OR REPLACE FUNCTION "ppRMR"(prog integer, provtype integer, caretime integer, ratetype integer, age numeric, asof timestamp)
+-- The regional market rate (RMR) for the RMR description of the program (the provider's, where the program uses
+-- the provider's), the provider's type, the child's age bracket, the care time and the rate type, as of a date
+-- (ValidateRMR.ReturnRMR); NULL when none is set.
+CREATE OR REPLACE FUNCTION "ppRMR"(prog integer, prov integer, caretime integer, ratetype integer, age numeric, asof timestamp)
 RETURNS numeric LANGUAGE sql STABLE AS $$
     SELECT r."Rate" FROM "tlkpRegionalMarketRate" r
-    JOIN "tblProgram" p ON p."ProgramID" = prog AND p."RMRDescriptionID" = r."RMRDescriptionID"
+    JOIN "tblProgram" g ON g."ProgramID" = prog
+    JOIN "tblProvider" p ON p."ProviderID" = prov AND p."ProviderTypeID" = r."ProviderTypeID"
     JOIN "tlkpAgeBracket" b ON b."AgeBracketId" = r."AgeBracketID" AND b."MinAge" <= age AND b."MaxAge" > age
-    WHERE r."ProviderTypeID" = provtype AND r."CareTimeID" = caretime AND r."RateTypeID" = ratetype AND r."EffectiveDate" <= asof
+    WHERE r."RMRDescriptionID" = CASE WHEN g."UseProviderRMR" THEN p."RMRDescriptionID" ELSE g."RMRDescriptionID" END
+      AND r."CareTimeID" = caretime AND r."RateTypeID" = ratetype AND r."EffectiveDate" <= asof
     ORDER BY r."EffectiveDate" DESC LIMIT 1
 $$;
 
@@ -75,7 +78,7 @@ BEGIN
         AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
         AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID");
     WITH det AS (
-        SELECT s."ChildID", s."ProviderID", c."FamilyID", c."BirthDate", p."ProviderTypeID", d.*,
+        SELECT s."ChildID", s."ProviderID", c."FamilyID", c."BirthDate", d.*,
                coalesce(d."ProgramID", (SELECT cp."ProgramID" FROM "tlnkChildProgram" cp WHERE cp."ChildID" = s."ChildID"
                                         ORDER BY cp."StartDate" DESC NULLS LAST LIMIT 1)) AS prog,
                greatest("criStartDate", coalesce(s."StartDate", "criStartDate"))::date AS pstart,
@@ -129,7 +132,7 @@ BEGIN
                CASE WHEN ct = 1 THEN coalesce("FullTimeRate", "PartTimeRate") ELSE coalesce("PartTimeRate", "FullTimeRate") END AS rate,
                CASE WHEN ct = 1 THEN coalesce("FullTimeCoPay", 0) ELSE coalesce("PartTimeCoPay", 0) END AS copay,
                CASE rt WHEN 1 THEN hours WHEN 3 THEN round(days * 0.2, 4) WHEN 4 THEN round((mstop - mstart + 1) / mdays, 2) ELSE days END AS units,
-               "ppRMR"(prog, "ProviderTypeID", ct, rt, "ppAge"("BirthDate", mstart), mstart) AS rmr
+               "ppRMR"(prog, "ProviderID", ct, rt, "ppAge"("BirthDate", mstart), mstart) AS rmr
         FROM calc
     ),
     ins AS (
@@ -226,6 +229,33 @@ LANGUAGE sql AS $$
                r."Breakfast", r."Lunch", r."Snack", r."Dinner", r."Notes", r."FamilySpecialistNotes"
         FROM r RETURNING 1)
     SELECT count(*)::integer FROM ins
+$$;
+
+-- Attendance being entered for the payment (tmpAttendanceHistoryDetail) replaces the recorded times of its days.
+CREATE OR REPLACE FUNCTION "TransferAttendanceHistoryDetailFromTemp"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    CREATE TEMP TABLE IF NOT EXISTS pp_days ON COMMIT DROP AS SELECT 0 AS id WITH NO DATA;
+    DELETE FROM pp_days;
+    INSERT INTO pp_days SELECT a."AttendanceHistoryID" FROM "tblAttendanceHistory" a
+    WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+      AND EXISTS (SELECT 1 FROM "tmpAttendanceHistoryDetail" t WHERE t."AttendanceHistoryID" = a."AttendanceHistoryID");
+    DELETE FROM "tblAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT id FROM pp_days);
+    INSERT INTO "tblAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID", "ScheduleDetailID",
+        "RateTypeID", "FullTimeRate", "PartTimeRate", "Pay", "ManualEntry", "EveningWeekendPercentageWeekly", "EveningWeekendPercentageMonthly")
+    SELECT t."AttendanceHistoryID", t."TimeIn", t."TimeOut", t."Hours", t."ProgramID", t."ClassroomID", t."ScheduleDetailID", t."RateTypeID",
+           t."FullTimeRate", t."PartTimeRate", t."Pay", true, t."EveningWeekendPercentageWeekly", t."EveningWeekendPercentageMonthly"
+    FROM "tmpAttendanceHistoryDetail" t WHERE t."AttendanceHistoryID" IN (SELECT id FROM pp_days);
+    GET DIAGNOSTICS n = ROW_COUNT;
+    UPDATE "tblAttendanceHistory" a SET "TotalHours" = (SELECT sum(d."Hours") FROM "tblAttendanceHistoryDetail" d
+                                                         WHERE d."AttendanceHistoryID" = a."AttendanceHistoryID")
+    WHERE a."AttendanceHistoryID" IN (SELECT id FROM pp_days);
+    DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT id FROM pp_days);
+    RETURN n;
+END
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
