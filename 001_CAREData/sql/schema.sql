@@ -5082,3 +5082,6 @@ CREATE TABLE "tblStage1Invoicing" (
     "ImportDate" timestamp NOT NULL,
     PRIMARY KEY ("Stage1InvoicingID")
 );
+-- Provider payments (payment part): the check that pays a ledger row (the check register lists a check's vouchers).
+ALTER TABLE "tblAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
+ALTER TABLE "tarcAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
