@@ -1,0 +1,47 @@
+<%@ Page Title="Attendance Entry" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <%  ' Views: 1 monthly by child, 2 daily by provider, 3 bulk by provider (child listing), 4 monthly by classroom.
+        Dim v As Integer = If(ViewData("View"), 1)
+        Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy") %>
+    <h2>Attendance Entry</h2>
+    <p><%= Html.ActionLink("Monthly", "Index", New With {.AttendanceView = 1})%> | <%= Html.ActionLink("Daily", "Index", New With {.AttendanceView = 2})%> |
+       <%= Html.ActionLink("Bulk", "Index", New With {.AttendanceView = 3})%> | <%= Html.ActionLink("Month and classroom", "Index", New With {.AttendanceView = 4})%></p>
+    <p>Accounting closing date: <%= Html.Encode(ViewData("AccountClosingDate"))%></p>
+    <form id="criteria" method="post">
+        <input type="hidden" name="View" value="<%= v %>" />
+    <% If v = 2 Then %>
+        <label>Provider ID <input name="ProviderID" /></label> <label>Child ID <input name="ChildID" /></label>
+        <label>Classroom ID <input name="ClassroomID" /></label> <label>Date <input name="AttendanceDate" value="<%= d("StopDate") %>" /></label>
+        <button type="button" onclick="run('CalculateAttendanceDaily','ShowDetail_Daily')">Calculate</button>
+    <% ElseIf v = 3 Then %>
+        <label>Provider ID <input name="ProviderID" /></label> <label>Classroom ID <input name="ClassroomIDCriteria" /></label>
+        <label>Start <input name="StartDateCriteria" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDateCriteria" value="<%= d("StopDate") %>" /></label>
+        <input type="hidden" name="AttendanceEntered" value="0" />
+        <button type="button" onclick="bulk('CalculateBulkAttendance')">Calculate</button>
+        <button type="button" onclick="bulk('SubmitAttendanceBulk')">Submit</button>
+        <button type="button" onclick="bulk('ClearBulk')">Clear</button>
+    <% Else %>
+        <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" /></label>
+        <% If v = 4 Then %><label>Classroom ID <input name="ClassroomID" /></label><% End If %>
+        <label>Start <input name="StartDate" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate") %>" /></label>
+        <input type="hidden" name="AttView" value="<%= v %>" />
+        <button type="button" onclick="run('CalculateAttendance','ShowDetail')">Calculate</button>
+    <% End If %>
+    </form>
+    <div id="message"></div>
+    <div id="detail"></div>
+    <script type="text/javascript">
+        // Calculate posts the criteria, then the detail grid is loaded below; bulk actions show their answer.
+        function body() { return new URLSearchParams(new FormData(document.getElementById('criteria'))); }
+        function bulk(action) {
+            var f = body(); f.set('ClassroomID', f.get('ClassroomIDCriteria')); f.set('StartDate', f.get('StartDateCriteria')); f.set('StopDate', f.get('StopDateCriteria'));
+            fetch(action, { method: 'POST', body: f }).then(function (r) { return r.text(); }).then(function (t) { document.getElementById('message').textContent = t; });
+        }
+        function run(calc, show) {
+            fetch(calc, { method: 'POST', body: body() }).then(function (r) { return r.json(); }).then(function (j) {
+                document.getElementById('message').textContent = j.message || '';
+                return fetch(show, { method: 'POST', body: body() });
+            }).then(function (r) { return r.text(); }).then(function (t) { document.getElementById('detail').innerHTML = t; });
+        }
+    </script>
+</asp:Content>
