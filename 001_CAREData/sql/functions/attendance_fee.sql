@@ -366,3 +366,43 @@ LANGUAGE sql STABLE AS $$
     WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN (
         SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
 $$;
+
+-- Attendance sheets (tblTimeSheet): the programs and providers of a child's schedules over the days; with no child,
+-- every active program (and no provider).
+CREATE OR REPLACE FUNCTION "NewTimeSheet_Program"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProgramID", p."ProgramName" FROM "tblProgram" p
+    WHERE CASE WHEN coalesce("criChildID", 0) = 0 THEN NOT p."Inactive" ELSE p."ProgramID" IN (
+        SELECT sd."ProgramID" FROM "tblSchedule" s JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        WHERE s."ChildID" = "criChildID" AND (s."StartDate" IS NULL OR "criStopDate" IS NULL OR s."StartDate" <= "criStopDate")
+          AND (s."StopDate" IS NULL OR "criStartDate" IS NULL OR s."StopDate" >= "criStartDate")) END
+    ORDER BY 2
+$$;
+
+CREATE OR REPLACE FUNCTION "NewTimeSheet_Provider"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderID", p."ProviderName" FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE s."ChildID" = "criChildID" AND (s."StartDate" IS NULL OR "criStopDate" IS NULL OR s."StartDate" <= "criStopDate")
+      AND (s."StopDate" IS NULL OR "criStartDate" IS NULL OR s."StopDate" >= "criStartDate")
+    GROUP BY p."ProviderID", p."ProviderName" ORDER BY bool_or(s."PrimaryProvider") DESC, max(s."StartDate") DESC
+$$;
+
+-- Written here because attendance sheet status entry's search needs it: sheets by ID, child or provider whose period
+-- overlaps the month searched (criteria left empty match everything).
+CREATE OR REPLACE FUNCTION "Search_AttendanceSheetStatus"("criID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("TimeSheetID" integer, "StartDate" timestamp, "StopDate" timestamp, "ChildID" integer, "ProviderID" integer,
+    "ChildName" text, "ProviderName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT t."TimeSheetID", t."StartDate", t."StopDate", t."ChildID", t."ProviderID",
+           coalesce(c."FirstName" || ' ' || c."LastName", ''), p."ProviderName"
+    FROM "tblTimeSheet" t LEFT JOIN "tblChild" c ON c."ChildID" = t."ChildID" LEFT JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce("criID", 0) = 0 OR t."TimeSheetID" = "criID") AND (coalesce("criChildID", 0) = 0 OR t."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR t."ProviderID" = "criProviderID")
+      AND ("criStartDate" IS NULL OR t."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR t."StartDate" <= "criStopDate")
+    ORDER BY t."TimeSheetID" DESC
+$$;
