@@ -1,0 +1,14 @@
+<%@ Page Title="Family fee" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Family)" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <% Html.RenderPartial("_FamilyHeader", Model) %>
+    <h3>Family fee</h3>
+    <form method="post" action="<%= Url.Action("UpdateFamilyFee", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>">
+        Payment plan date <%= Html.TextBox("PaymentPlanDate", If(Model.PaymentPlanDate.HasValue, Model.PaymentPlanDate.Value.ToShortDateString(), "")) %>
+        <input type="submit" value="Save" />
+    </form>
+    <p>Total balance <%= ViewData("TotalBalance") %>; payment plan balance <%= ViewData("PPTotalBalance") %>; over 30 days <%= ViewData("OverDue30Days") %></p>
+    <% For Each key In New String() {"FeeList", "FullFees", "Invoices"} %>
+    <h4><%= key %></h4>
+    <% If ViewData(key) IsNot Nothing Then Html.RenderPartial("_Rows", ViewData(key)) %>
+    <% Next %>
+</asp:Content>

@@ -1,0 +1,6 @@
+<%@ Page Title="Need status" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Family)" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <% Html.RenderPartial("_FamilyHeader", Model) %>
+    <h3>Need status</h3>
+    <% Html.RenderAction("List", "FamilyNeedStatus", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+</asp:Content>

@@ -1,0 +1,6 @@
+<%@ Page Title="Status entries" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Family)" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <% Html.RenderPartial("_FamilyHeader", Model) %>
+    <h3>Status entries</h3>
+    <% Html.RenderAction("List", "FamilyStatusEntry", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+</asp:Content>
