@@ -433,3 +433,37 @@ BEGIN
     END LOOP;
 END
 $$;
+
+-- case-child-provider: the form control properties the child screens read (ChildController reads
+-- frmChild.Dec2Age's Visible property to decide whether the fiscal-year age shows; hidden here).
+INSERT INTO "tlkpProperty" ("PropertyType", "PropertyName", "PropertyAlias")
+    SELECT 1, 'Visible', 'Visible' WHERE NOT EXISTS (SELECT 1 FROM "tlkpProperty" WHERE "PropertyName" = 'Visible');
+INSERT INTO "tlkpObject" ("ObjectTypeID", "ObjectName", "ObjectAlias", "CARENETObjectName")
+    SELECT 1, 'frmChild', 'Child', 'frmChild' WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" WHERE "ObjectName" = 'frmChild');
+INSERT INTO "tlkpObjectControl" ("ObjectID", "ControlName", "ControlAlias", "CARENETControlName")
+    SELECT o."ObjectID", 'Dec2Age', 'Age as of fiscal year', 'Dec2Age' FROM "tlkpObject" o WHERE o."ObjectName" = 'frmChild'
+      AND NOT EXISTS (SELECT 1 FROM "tlkpObjectControl" c WHERE c."ObjectID" = o."ObjectID" AND c."CARENETControlName" = 'Dec2Age');
+INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value", "SysLock")
+    SELECT c."ObjectControlID", p."PropertyID", 'False', false FROM "tlkpObjectControl" c JOIN "tlkpObject" o ON o."ObjectID" = c."ObjectID", "tlkpProperty" p
+    WHERE o."ObjectName" = 'frmChild' AND c."CARENETControlName" = 'Dec2Age' AND p."PropertyName" = 'Visible'
+      AND NOT EXISTS (SELECT 1 FROM "tlnkObjectControlProperty" x WHERE x."ObjectControlID" = c."ObjectControlID" AND x."PropertyID" = p."PropertyID");
+-- System options that the child, provider and schedule screens read without a default (0: off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT v.n, v.v FROM (VALUES
+        ('RequireChildRace', '0'), ('RequireChildSpecialNeed', '0'), ('RequireChildSchool', '0'),
+        ('RequireChildSchoolAge', '0'), ('ReqChildEnrollDateAfterFamilyFirstSrvDate', '0'),
+        ('MissingChildEnrolledDate', '0'), ('InactiveProviderValidation', '0'), ('IgnoreRateBookRateType', '0'),
+        ('RMROverride', '0'), ('PreventChangesPostPaymentSubmit', '0'), ('PreventCopySchedule', '0'),
+        ('GenerateNewProgramNOA', '0'), ('GenerateChangeProgramNOA', '0'), ('GenerateNewScheduleNOA', '0'),
+        ('ValidateScheduleWithProviderHours', '0'), ('ValidateScheduleWithFamilyNeed', '0'),
+        ('ValidateScheduleTimeOverlap', '0'), ('SyncScheduleRateBook', '0'), ('SetSpecialNeedsRMRCheckBoxes', '0'),
+        ('DefaultSpecialNeedsRMRCheckBox', '0'), ('ScheduleGAINNumber', '0'),
+        ('ScheduleChangeFamilyFeeNotification', '0'), ('ScheduleCopyCurrentDate', '0'),
+        ('RequireScheduleWithinCertificationDates', '0'), ('AllowChildTermGreaterThanCertStop', '0'),
+        ('AllowDupChildSSN', '0'), ('AutoUpdateEveningWeekend', '0'),
+        ('AllowModificationToDailyAndWeeklyTotalHours', '0'), ('DefaultCaseNumber', '0'),
+        ('ChildGetsFamilyCaseNumber', '0'), ('MaximumUnexcusedDays', '0'), ('MaximumBestInterestDays', '0'),
+        ('LimitationOnPaymentWhenChildExceedsBIDays', '0'), ('DatePacketGiven', '0'),
+        ('ProviderDisableNotificationOfCopyMainAddress', '0'), ('AllowAPIDDuplicate', '0'),
+        ('AllowDupProviderEmail', '0')) v(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);

@@ -1,0 +1,8 @@
+<%@ Page Title="Child EmergencyContactInfo" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Child)" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server">
+<% Html.RenderPartial("_Child", Model) %>
+<form method="post" action="<%= Url.Action("UpdateEmergencyContactInfo", "Child", New With {.id = Model.ID}) %>">
+PhysicianName <%= Html.TextBox("PhysicianName", Model.PhysicianName) %> PhysicianPhoneNumber <%= Html.TextBox("PhysicianPhoneNumber", Model.PhysicianPhoneNumber) %>
+<input type="submit" value="Save" /></form>
+<% Html.RenderAction("List", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>
+</asp:Content>

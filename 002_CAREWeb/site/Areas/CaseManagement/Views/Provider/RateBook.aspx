@@ -1,0 +1,10 @@
+<%@ Page Title="Provider rate book" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server">
+<% Html.RenderPartial("_Provider", Model) %>
+<form method="post" action="<%= Url.Action("RateBook", "Provider", New With {.id = Model.ID}) %>">
+    <label for="RateBookID">RateBookID</label> <%= Html.TextBox("RateBookID", Model.RateBookID) %>
+    <input type="submit" value="Show" />
+</form>
+<p>Descriptions: <% If ViewData("Description") IsNot Nothing Then For Each d In ViewData("Description") %><%= Html.Encode(d.ToString()) %>; <% Next : End If %></p>
+<p>Effective dates: <% If ViewData("EffectiveDate") IsNot Nothing Then For Each d In ViewData("EffectiveDate") %><%= Html.Encode(If(TypeOf d Is SelectListItem, d.Text, d.ToString())) %>; <% Next : End If %></p>
+</asp:Content>

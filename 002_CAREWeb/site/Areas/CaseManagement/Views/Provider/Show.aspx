@@ -1,0 +1,9 @@
+<%@ Page Title="Provider" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server">
+<% Html.RenderPartial("_Provider", Model) %>
+<form method="post" action="<%= Url.Action("Update", "Provider", New With {.id = Model.ID}) %>">
+    <% Html.RenderPartial("_ProviderFields", Model) %>
+    <input type="submit" value="Save" />
+</form>
+<form method="post" action="<%= Url.Action("Delete", "Provider", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+</asp:Content>

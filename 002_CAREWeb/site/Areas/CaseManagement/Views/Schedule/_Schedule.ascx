@@ -1,0 +1,14 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.Schedule)" %>
+<%-- The schedule's heading, its tabs (ScheduleController's actions) and the validation messages of the request. --%>
+<h2>Schedule <%= Model.ID %>: child <%= Model.ChildID %>, provider <%= Model.ProviderID %></h2>
+<p>
+<% For Each tab In {"Show", "Dashboard", "Regular", "Vacation", "OtherRates", "FixedFees", "NOACertificate", "Compliance", "Invoice"} %>
+    <%= Html.ActionLink(tab, tab, "Schedule", New With {.id = Model.ID, .ScheduleDetailView = ViewData("ScheduleDetailView")}, Nothing) %> |
+<% Next %>
+    <%= Html.RouteLink("Enrollment", "ScheduleEnrollmentBase", New With {.id = Model.ID, .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0)}) %> |
+    <%= Html.ActionLink("Child", "Show", "Child", New With {.id = Model.ChildID}, Nothing) %> |
+    <%= Html.ActionLink("Provider", "Show", "Provider", New With {.id = Model.ProviderID}, Nothing) %>
+</p>
+<% If ViewData("ValidationErrors") IsNot Nothing Then %>
+<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
+<% End If %>
