@@ -6,11 +6,4 @@
     <p><%= Html.Encode(Session("SYSTEM_FAILURE_NOTICE")) %></p>
     <p>Error detail: <%= Html.Encode(info.Exception.Message) %></p>
     <% End If %>
-    <% If ViewData("ValidationErrors") IsNot Nothing Then %>
-    <ul>
-        <% For Each e In ViewData("ValidationErrors") %>
-        <li><%= Html.Encode(e.Field) %>: <%= e.Message %></li>
-        <% Next %>
-    </ul>
-    <% End If %>
 </asp:Content>

@@ -1,0 +1,45 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%
+    ' The rows of the model (a list) by reflection. Columns: the <Property>_Width keys that the controller
+    ' puts into ViewData, else the item type's simple properties. Each row links Show and Edit and posts Delete.
+    Dim rows = If(TryCast(Model, IEnumerable), New Object() {}).Cast(Of Object)().ToList()
+    Dim itemType As Type = If(rows.Count > 0, rows(0).GetType(), Nothing)
+    If Model IsNot Nothing Then
+        Dim listType = Model.GetType().GetInterfaces().FirstOrDefault(Function(i) i.IsGenericType AndAlso i.GetGenericTypeDefinition() Is GetType(IEnumerable(Of )))
+        If listType IsNot Nothing Then itemType = listType.GetGenericArguments()(0)
+    End If
+    Dim columns = ViewData.Keys.Where(Function(k) k.EndsWith("_Width") AndAlso k <> "ActionButton_Width").Select(Function(k) k.Substring(0, k.Length - 6)).ToList()
+    If columns.Count = 0 AndAlso itemType IsNot Nothing Then
+        Dim audit = New String() {"ID", "EntryDate", "EntryUserID", "UpdateDate", "UpdateUserID"}
+        columns = itemType.GetProperties().Where(Function(p)
+                                                     Dim pt = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+                                                     Return (pt.IsPrimitive OrElse pt Is GetType(String) OrElse pt Is GetType(Date) OrElse pt Is GetType(Decimal)) AndAlso Not audit.Contains(p.Name) AndAlso p.GetIndexParameters().Length = 0
+                                                 End Function).Select(Function(p) p.Name).ToList()
+    End If
+    Dim Cell As Func(Of Object, String, String) =
+        Function(item, name)
+            Dim p = item.GetType().GetProperty(name)
+            Dim value = If(p Is Nothing, Nothing, p.GetValue(item, Nothing))
+            If TypeOf value Is Boolean Then Return If(CBool(value), "Yes", "")
+            If TypeOf value Is Date Then Return If(CDate(value).TimeOfDay.Ticks = 0, CDate(value).ToShortDateString(), CDate(value).ToString())
+            Return If(value Is Nothing, "", value.ToString())
+        End Function
+%>
+<table class="list">
+    <tr>
+        <% For Each c In columns %><th style="width:<%= ViewData(c & "_Width") %>"><%= Html.Encode(System.Text.RegularExpressions.Regex.Replace(c, "(?<=[a-z])(?=[A-Z])", " ")) %></th><% Next %>
+        <th style="width:<%= ViewData("ActionButton_Width") %>"></th>
+    </tr>
+    <% For Each item In rows
+           Dim id = Cell(item, "ID") %>
+    <tr>
+        <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
+        <td>
+            <a href="<%= Url.Action("Show", New With {.id = id, .parentId = ViewData("parentId")}) %>">Show</a>
+            <a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a>
+            <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+        </td>
+    </tr>
+    <% Next %>
+</table>
+<% If rows.Count = 0 Then %><p>No records.</p><% End If %>

@@ -1,0 +1,18 @@
+<%@ Page Title="Show" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2><%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
+    <%
+        Dim fields = New ViewDataDictionary(ViewData)
+        fields("FieldsReadOnly") = True
+        Html.RenderPartial("_Fields", Model, fields)
+        Dim key = If(Model Is Nothing, Nothing, Model.GetType().GetProperty("ID"))
+        Dim id = If(key Is Nothing, Nothing, key.GetValue(Model, Nothing))
+    %>
+    <% If id IsNot Nothing AndAlso CLng(id) <> 0 Then %>
+    <p>
+        <a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a>
+        <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+    </p>
+    <% End If %>
+    <% Html.RenderPartial("_BackLink") %>
+</asp:Content>

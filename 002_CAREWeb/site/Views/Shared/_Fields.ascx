@@ -1,0 +1,50 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%
+    ' The record's own fields, found by reflection: an entity's EDM scalar properties (another model's
+    ' simple properties with a setter), leaving out the key, EntityKey/EntityState, navigation properties
+    ' and the audit columns. Inputs carry the property names that BindModel reads; a foreign key is a
+    ' select list where the controller has put one into ViewData under its name. With ViewData
+    ' "FieldsReadOnly" the values are shown instead.
+    Dim audit = New String() {"EntryDate", "EntryUserID", "UpdateDate", "UpdateUserID"}
+    Dim showOnly = ViewData("FieldsReadOnly") IsNot Nothing
+%>
+<% If Model IsNot Nothing Then %>
+<table class="fields">
+<%  For Each p In Model.GetType().GetProperties()
+        Dim edm = TryCast(Attribute.GetCustomAttribute(p, GetType(System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute)), System.Data.Entity.Core.Objects.DataClasses.EdmScalarPropertyAttribute)
+        Dim pt = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)
+        Dim simple = pt.IsPrimitive OrElse pt Is GetType(String) OrElse pt Is GetType(Date) OrElse pt Is GetType(Decimal) OrElse pt Is GetType(Guid)
+        If Not simple OrElse p.GetIndexParameters().Length > 0 OrElse audit.Contains(p.Name) Then Continue For
+        If TypeOf Model Is System.Data.Entity.Core.Objects.DataClasses.EntityObject Then
+            If edm Is Nothing OrElse edm.EntityKeyProperty Then Continue For
+        ElseIf Not p.CanWrite OrElse p.Name = "ID" Then
+            Continue For
+        End If
+        Dim value = p.GetValue(Model, Nothing)
+        Dim text As String = Nothing
+        If TypeOf value Is Date Then
+            Dim d As Date = value
+            text = If(d = Date.MinValue, "", If(d.TimeOfDay.Ticks = 0, d.ToShortDateString(), d.ToString()))
+        ElseIf value IsNot Nothing Then
+            text = value.ToString()
+        End If
+        Dim choices = TryCast(ViewData(p.Name), IEnumerable(Of SelectListItem))
+        Dim label = System.Text.RegularExpressions.Regex.Replace(p.Name, "(?<=[a-z])(?=[A-Z])", " ")
+%>
+    <tr>
+        <th><label for="<%= p.Name %>"><%= Html.Encode(label) %></label></th>
+        <td>
+<%      If showOnly Then %>
+            <%= Html.Encode(If(choices IsNot Nothing, choices.Where(Function(c) c.Value = text).Select(Function(c) c.Text).FirstOrDefault(), If(pt Is GetType(Boolean), If(CBool(If(value, False)), "Yes", "No"), text))) %>
+<%      ElseIf choices IsNot Nothing Then %>
+            <%= Html.DropDownList(p.Name, choices.Select(Function(c) New SelectListItem With {.Value = c.Value, .Text = c.Text, .Selected = c.Value = text}), "") %>
+<%      ElseIf pt Is GetType(Boolean) Then %>
+            <%= Html.CheckBox(p.Name, CBool(If(value, False))) %>
+<%      Else %>
+            <%= Html.TextBox(p.Name, text) %>
+<%      End If %>
+        </td>
+    </tr>
+<%  Next %>
+</table>
+<% End If %>
