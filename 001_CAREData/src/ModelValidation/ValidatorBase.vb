@@ -3,7 +3,7 @@ Public MustInherit Class ValidatorBase
 
 #Region " Objects "
 
-    Private _Validations As List(Of ValidationBase)
+    Private _Validations As New List(Of ValidationBase)
     Private _IsValid As Boolean
 
 #End Region

@@ -16,6 +16,8 @@
                                                      Return (pt.IsPrimitive OrElse pt Is GetType(String) OrElse pt Is GetType(Date) OrElse pt Is GetType(Decimal)) AndAlso Not audit.Contains(p.Name) AndAlso p.GetIndexParameters().Length = 0
                                                  End Function).Select(Function(p) p.Name).ToList()
     End If
+    ' The row's id: its ID property, else the first property named ...ID (list items such as ProgramID).
+    Dim keyName = If(itemType Is Nothing OrElse itemType.GetProperty("ID") IsNot Nothing, "ID", itemType.GetProperties().Select(Function(p) p.Name).FirstOrDefault(Function(n) n.EndsWith("ID")))
     Dim Cell As Func(Of Object, String, String) =
         Function(item, name)
             Dim p = item.GetType().GetProperty(name)
@@ -31,7 +33,7 @@
         <th style="width:<%= ViewData("ActionButton_Width") %>"></th>
     </tr>
     <% For Each item In rows
-           Dim id = Cell(item, "ID") %>
+           Dim id = Cell(item, keyName) %>
     <tr>
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>

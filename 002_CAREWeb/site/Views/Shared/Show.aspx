@@ -5,7 +5,8 @@
         Dim fields = New ViewDataDictionary(ViewData)
         fields("FieldsReadOnly") = True
         Html.RenderPartial("_Fields", Model, fields)
-        Dim key = If(Model Is Nothing, Nothing, Model.GetType().GetProperty("ID"))
+        ' The record's id: its ID property, else the first property named ...ID (list items such as ProgramID).
+        Dim key = If(Model Is Nothing, Nothing, If(Model.GetType().GetProperty("ID"), Model.GetType().GetProperties().FirstOrDefault(Function(p) p.Name.EndsWith("ID"))))
         Dim id = If(key Is Nothing, Nothing, key.GetValue(Model, Nothing))
     %>
     <% If id IsNot Nothing AndAlso CLng(id) <> 0 Then %>

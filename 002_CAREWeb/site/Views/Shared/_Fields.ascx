@@ -1,7 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%
     ' The record's own fields, found by reflection: an entity's EDM scalar properties (another model's
-    ' simple properties with a setter), leaving out the key, EntityKey/EntityState, navigation properties
+    ' simple properties with a setter), leaving out the key ID, EntityKey/EntityState, navigation properties
     ' and the audit columns. Inputs carry the property names that BindModel reads; a foreign key is a
     ' select list where the controller has put one into ViewData under its name. With ViewData
     ' "FieldsReadOnly" the values are shown instead.
@@ -16,7 +16,7 @@
         Dim simple = pt.IsPrimitive OrElse pt Is GetType(String) OrElse pt Is GetType(Date) OrElse pt Is GetType(Decimal) OrElse pt Is GetType(Guid)
         If Not simple OrElse p.GetIndexParameters().Length > 0 OrElse audit.Contains(p.Name) Then Continue For
         If TypeOf Model Is System.Data.Entity.Core.Objects.DataClasses.EntityObject Then
-            If edm Is Nothing OrElse edm.EntityKeyProperty Then Continue For
+            If edm Is Nothing OrElse (edm.EntityKeyProperty AndAlso p.Name = "ID") Then Continue For
         ElseIf Not p.CanWrite OrElse p.Name = "ID" Then
             Continue For
         End If
@@ -41,7 +41,7 @@
 <%      ElseIf pt Is GetType(Boolean) Then %>
             <%= Html.CheckBox(p.Name, CBool(If(value, False))) %>
 <%      Else %>
-            <%= Html.TextBox(p.Name, text) %>
+            <%= Html.TextBox(p.Name, text, New With {.class = If(pt Is GetType(Date), "date", If(pt.IsPrimitive OrElse pt Is GetType(Decimal), "number", "text"))}) %>
 <%      End If %>
         </td>
     </tr>

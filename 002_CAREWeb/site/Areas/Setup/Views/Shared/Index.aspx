@@ -1,7 +1,9 @@
 <%@ Page Title="Setup" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
-    <%-- A setup screen: its name (SetupItemDisplay), an Add link and its list, rendered in place. --%>
+    <%-- A setup screen: its name (SetupItemDisplay), an Add link and its list, rendered in place; a screen
+         whose rows belong to a parent record (a school's hours, a specialist's worker numbers) takes ?parentId=. --%>
+    <% Dim parentId As Integer : Integer.TryParse(Request.QueryString("parentId"), parentId) %>
     <h2><%= Html.Encode(ViewData("SetupItemDisplay")) %></h2>
-    <p><a href="<%= Url.Action("Add") %>">Add <%= Html.Encode(ViewData("SetupItemDisplay")) %></a></p>
-    <% Html.RenderAction("ListContent") %>
+    <p><a href="<%= Url.Action("Add", New With {.parentId = parentId}) %>">Add <%= Html.Encode(ViewData("SetupItemDisplay")) %></a></p>
+    <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
 </asp:Content>
