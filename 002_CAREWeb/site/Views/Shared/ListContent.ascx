@@ -1,14 +1,14 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%
     ' The rows of the model (a list) by reflection. Columns: the <Property>_Width keys that the controller
-    ' puts into ViewData, else the item type's simple properties. Each row links Show and Edit and posts Delete.
+    ' puts into ViewData that the item type has, else the item type's simple properties. Each row links Show and Edit and posts Delete.
     Dim rows = If(TryCast(Model, IEnumerable), New Object() {}).Cast(Of Object)().ToList()
     Dim itemType As Type = If(rows.Count > 0, rows(0).GetType(), Nothing)
     If Model IsNot Nothing Then
         Dim listType = Model.GetType().GetInterfaces().FirstOrDefault(Function(i) i.IsGenericType AndAlso i.GetGenericTypeDefinition() Is GetType(IEnumerable(Of )))
         If listType IsNot Nothing Then itemType = listType.GetGenericArguments()(0)
     End If
-    Dim columns = ViewData.Keys.Where(Function(k) k.EndsWith("_Width") AndAlso k <> "ActionButton_Width").Select(Function(k) k.Substring(0, k.Length - 6)).ToList()
+    Dim columns = ViewData.Keys.Where(Function(k) k.EndsWith("_Width") AndAlso k <> "ActionButton_Width").Select(Function(k) k.Substring(0, k.Length - 6)).Where(Function(c) itemType Is Nothing OrElse itemType.GetProperty(c) IsNot Nothing).ToList()
     If columns.Count = 0 AndAlso itemType IsNot Nothing Then
         Dim audit = New String() {"ID", "EntryDate", "EntryUserID", "UpdateDate", "UpdateUserID"}
         columns = itemType.GetProperties().Where(Function(p)

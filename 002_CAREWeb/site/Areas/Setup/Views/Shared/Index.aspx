@@ -5,5 +5,6 @@
     <% Dim parentId As Integer : Integer.TryParse(Request.QueryString("parentId"), parentId) %>
     <h2><%= Html.Encode(ViewData("SetupItemDisplay")) %></h2>
     <p><a href="<%= Url.Action("Add", New With {.parentId = parentId}) %>">Add <%= Html.Encode(ViewData("SetupItemDisplay")) %></a></p>
+    <% If ViewContext.Controller.GetType().GetMethod("ShowSearch") IsNot Nothing Then Html.RenderPartial("_Search") %>
     <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
 </asp:Content>
