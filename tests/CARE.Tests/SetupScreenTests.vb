@@ -1,0 +1,163 @@
+Imports System.Net
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' The Setup screens (jobs J244-J338) over HTTP on the started site, as a user goes through them: the
+''' screen's Add form (the shared templates) is filled and posted, the new row shows in the screen's list,
+''' its Edit form changes it and Delete removes it.
+''' </summary>
+<Collection("Site")>
+Public Class SetupScreenTests
+    Private ReadOnly Site As SiteFixture
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+    End Sub
+
+    <Theory>
+    <InlineData("AbsenceType")>
+    <InlineData("AccountCode")>
+    <InlineData("AgeBracket")>
+    <InlineData("AgeGroup")>
+    <InlineData("BankAccount")>
+    <InlineData("AttendanceSheetStatus")>
+    <InlineData("AttendanceSheetStatusGroup")>
+    <InlineData("AttendanceSheetStatusGroupProgram")>
+    <InlineData("AttendanceSheetText")>
+    <InlineData("BillingCategory")>
+    <InlineData("CareTime")>
+    <InlineData("CaseNumber")>
+    <InlineData("CertificateText")>
+    <InlineData("ChildStatus")>
+    <InlineData("ComplianceTask")>
+    <InlineData("ContactType")>
+    <InlineData("DirectDepositAccountType")>
+    <InlineData("Division")>
+    <InlineData("DocumentCategory")>
+    <InlineData("EducationLevel")>
+    <InlineData("Eligibility")>
+    <InlineData("Employer")>
+    <InlineData("Ethnicity")>
+    <InlineData("FamilyFeeDescription")>
+    <InlineData("FamilyFeeSchedule")>
+    <InlineData("FamilyMember")>
+    <InlineData("FamilyNOACategory")>
+    <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
+    <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument")>
+    <InlineData("FamilyNOATemplate")>
+    <InlineData("FamilyRequiredDocument")>
+    <InlineData("FamilyStatus")>
+    <InlineData("FixedFeeType")>
+    <InlineData("FoodProgramEligibility")>
+    <InlineData("FoodProgramEligibilityStatus")>
+    <InlineData("FullTimeCutoff")>
+    <InlineData("FullTimeCutoffByProgram")>
+    <InlineData("Gender")>
+    <InlineData("GradeLevel")>
+    <InlineData("Holiday")>
+    <InlineData("Immunization")>
+    <InlineData("IncomeSource")>
+    <InlineData("IndustryType")>
+    <InlineData("IntakeTransactionType")>
+    <InlineData("MaritalStatus")>
+    <InlineData("NativeLanguage")>
+    <InlineData("NeedStatus")>
+    <InlineData("NoCareReason")>
+    <InlineData("OtherRateDescription")>
+    <InlineData("ParticipantOtherDocumentsST110A")>
+    <InlineData("PaymentMethod")>
+    <InlineData("PaymentType")>
+    <InlineData("PovertyThreshold")>
+    <InlineData("Program")>
+    <InlineData("ProgramGroup")>
+    <InlineData("ProgramGroupProgram")>
+    <InlineData("ProviderClassification")>
+    <InlineData("ProviderNOATemplate")>
+    <InlineData("ProviderNonOperationalDayType")>
+    <InlineData("ProviderOtherDocumentsST110A")>
+    <InlineData("ProviderRequiredDocument")>
+    <InlineData("ProviderStatus")>
+    <InlineData("ProviderType")>
+    <InlineData("RMRDescription")>
+    <InlineData("RMRMultiplier")>
+    <InlineData("Race")>
+    <InlineData("Rank")>
+    <InlineData("RateBook")>
+    <InlineData("RateBookDetailDescription")>
+    <InlineData("RateType")>
+    <InlineData("RegionalMarketRate")>
+    <InlineData("Relationship")>
+    <InlineData("ScheduleMemo")>
+    <InlineData("ScheduleStatus")>
+    <InlineData("SchoolTrackTemplate")>
+    <InlineData("SMSTemplate")>
+    <InlineData("SpecialNeed")>
+    <InlineData("Specialist")>
+    <InlineData("SpecialistUser")>
+    <InlineData("TerminationReason")>
+    <InlineData("TransactionType")>
+    <InlineData("VendorType")>
+    <InlineData("ZipCodeGroup")>
+    <InlineData("ZipCodeGroupZipCode")>
+    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String)
+        Dim path = "/Setup/" & screen
+        Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
+        Dim add = Site.GetPage(path & "/Add")
+        Dim created = Site.Post(FormAction(add), Filled(add, tag, tag))
+        Dim id = Regex.Match(created, path & "/Edit/(\d+)\?").Groups(1).Value
+        Assert.True(id <> "", "Create did not show the new row: " & created)
+        Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(path))
+
+        Dim edit = Site.GetPage(path & "/Edit/" & id)
+        Dim changed = Filled(edit, tag, tag & "E")
+        Dim updated = Site.Post(FormAction(edit), changed)
+        Assert.DoesNotContain("class=""error""", updated)
+        If changed.Contains(tag & "E") Then Assert.Contains(tag & "E", updated)
+
+        Assert.Contains("successfully deleted", Site.Post(path & "/Delete/" & id))
+        Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(path))
+    End Sub
+
+    <Fact>
+    Public Sub AddWithoutRequiredFieldsIsRefusedWithTheValidatorsMessages()
+        ' VendorTypeValidator adds its rules to the list that its base validator starts.
+        Dim refused = Site.Post("/Setup/VendorType/Create", "Name", "", "Code", "C1", "GLNumber", "")
+        Assert.Contains("<h2>Add Vendor Type</h2>", refused)
+        Assert.Contains("You must enter a name.", refused)
+        Assert.Contains("You must enter a GL Number.", refused)
+        Assert.DoesNotContain("You must enter a code.", refused)
+    End Sub
+
+    ''' <summary>The form's action, where its fields are posted.</summary>
+    Private Shared Function FormAction(page As String) As String
+        Return WebUtility.HtmlDecode(Regex.Match(page, "<form method=""post"" action=""([^""]*)"">").Groups(1).Value)
+    End Function
+
+    ''' <summary>
+    ''' The form's fields as a user sends them: hidden values as they are, a checkbox left unticked (its
+    ''' hidden "false"), the first choice of a list; an empty number or date gets one, and a text field that
+    ''' is empty or holds <paramref name="typed"/> gets <paramref name="text"/> (digits for a zip code or phone).
+    ''' </summary>
+    Private Shared Function Filled(page As String, typed As String, text As String) As String()
+        Dim fields As New List(Of String)
+        Dim form = Regex.Match(page, "<form method=""post"" action=""[^""]*"">(.*?)</form>", RegexOptions.Singleline).Groups(1).Value
+        For Each input As Match In Regex.Matches(form, "<input ([^>]*)/>")
+            Dim attrs = Regex.Matches(input.Groups(1).Value, "(\w+)=""([^""]*)""").Cast(Of Match)().ToDictionary(Function(m) m.Groups(1).Value, Function(m) WebUtility.HtmlDecode(m.Groups(2).Value))
+            If Not attrs.ContainsKey("name") OrElse attrs("type") = "checkbox" Then Continue For
+            Dim value = attrs("value")
+            Select Case If(attrs.ContainsKey("class"), attrs("class"), "")
+                Case "number" : If value = "" OrElse value = "0" Then value = "1"
+                Case "date" : If value = "" Then value = "01/01/2026"
+                Case "text" : If value = "" OrElse value = typed Then value = text
+            End Select
+            ' The validators take only a zip code or phone number of the right digits.
+            If attrs("name").EndsWith("ZipCode") AndAlso value = text Then value = "95814"
+            If attrs("name").EndsWith("Phone") AndAlso value = text Then value = "9165551234"
+            fields.AddRange({attrs("name"), value})
+        Next
+        For Each list As Match In Regex.Matches(form, "<select[^>]*name=""([^""]*)""[^>]*>(.*?)</select>", RegexOptions.Singleline)
+            fields.AddRange({list.Groups(1).Value, Regex.Match(list.Groups(2).Value, "<option[^>]*value=""([^""]+)""").Groups(1).Value})
+        Next
+        Return fields.ToArray()
+    End Function
+End Class
