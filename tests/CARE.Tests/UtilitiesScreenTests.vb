@@ -1,0 +1,333 @@
+Imports System.IO
+Imports System.Net
+Imports System.Text
+Imports System.Text.RegularExpressions
+Imports System.Data.Entity.Core.EntityClient
+Imports CAREData
+Imports OfficeOpenXml
+
+''' <summary>
+''' The Utilities, Security and Documentation screens over HTTP on the shared started site, reached by address behind
+''' the expired licence, with rows the tests make; and the rules they rest on: a right granted or withdrawn, a refused
+''' import row, the SMS status callback.
+''' </summary>
+<Collection("Site")>
+Public Class UtilitiesScreenTests
+    Private ReadOnly Site As SiteFixture
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+    End Sub
+
+    <Fact>
+    Public Sub ARightGrantedOrWithdrawnChangesWhatAUserMayDo()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Contains(">" & groupName & "</option>", Site.GetPage("/Utilities/Security"))
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim logon = NewUser(groupID, Nothing)
+        Dim session = SignIn(logon, "Passw0rd1")
+        Dim securityForm = Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'SecurityForm'").ToString()
+        Dim grantAll = Function() Site.Fetch(session, "/Utilities/Security/GrantAll", SiteFixture.Form("groupName", groupName))
+
+        Assert.Equal("True", grantAll())
+        Assert.Contains("Edit False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", securityForm, "propertyType", "Edit", "GroupID", groupID.ToString()))
+        Assert.Equal("False", grantAll())
+        Assert.Contains("Edit True", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", securityForm, "propertyType", "Edit", "GroupID", groupID.ToString()))
+        Assert.Equal("True", grantAll())
+    End Sub
+
+    <Fact>
+    Public Sub GroupScreensCopyRightsAndTheSecurityAreaUpdatesOne()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Security/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Assert.Equal("True", Site.Post("/Utilities/Group/CopyGroupRights", "GroupsFrom", "1", "GroupsTo", groupID.ToString()))
+        Assert.Contains("<h2>Security</h2>", Site.GetPage("/Security/Group/Show?rolename=" & groupName))
+        Dim right = Sql("SELECT ""SecurityID"" FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0 ORDER BY 1 LIMIT 1", groupID).ToString()
+        Assert.Equal("The update worked", Site.GetPage("/Security/Group/Update?checked=false&type=View&value=" & right))
+        Assert.False(CBool(Sql("SELECT ""CanView"" FROM ""tlnkSecurity"" WHERE ""SecurityID"" = @p0", CInt(right))))
+    End Sub
+
+    <Fact>
+    Public Sub UsersAreFoundAndTheirLocksCleared()
+        Dim logon = NewUser(1, Nothing)
+        Assert.Contains(">" & logon & "</a>", Site.GetPage("/Utilities/User/Search?Name=&UserName=" & logon))
+        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon))
+        Sql("INSERT INTO ""tsysLock"" (""Item"", ""Locked"", ""UserID"") VALUES (@p0, true, @p1)", "lock" & logon, userID)
+        Assert.Contains("lock" & logon, Site.GetPage("/Utilities/User/Show/" & userID))
+        Site.Post("/Utilities/User/DeleteLock", "Items", "lock" & logon, "SelectedUserID", userID.ToString())
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tsysLock"" WHERE ""UserID"" = @p0", userID))
+    End Sub
+
+    <Fact>
+    Public Sub ARestrictedRightOnAFamilyIsAddedListedAndDeleted()
+        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", NewUser(1, Nothing)))
+        Dim familyID = NewFamily(Nothing, 1)
+        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, "UserID", userID.ToString(), "ObjectTypeID", "0",
+                  "ObjectID", familyID.ToString(), "Notes", "restricted", "CanView", "true", "CanAdd", "false", "CanEdit", "false", "CanDelete", "false")
+        Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
+        Site.Post("/Utilities/UserRestrictedRights/RightsDelete", "UserID", userID.ToString(), "ObjectTypeID", "0", "ID", familyID.ToString())
+        Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
+    End Sub
+
+    <Fact>
+    Public Sub PasswordResetMailsATemporaryPasswordThatMustBeChanged()
+        Dim email = TestData.UniqueText() & "@example.org"
+        Dim logon = NewUser(1, email)
+        Dim mailFolder = Path.Combine(Site.Root, ".run", "mail")
+        Assert.Contains("""error"":""""", Site.GetPage("/Authentication/ResetPassword?UserName=" & logon))
+        Dim mail = Directory.GetFiles(mailFolder).Select(Function(f) File.ReadAllText(f)).Single(Function(t) t.Contains("To: " & email))
+        Dim temporary = Regex.Match(mail, "Your temporary password is: (.+)").Groups(1).Value.Trim()
+
+        Dim session As New CookieContainer
+        Assert.Contains("must be changed", Site.Fetch(session, "/Authentication/ForcePasswordChange?username=" & logon & "&password=" & Uri.EscapeDataString(temporary), Nothing))
+        Dim userID = Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon).ToString()
+        Assert.Contains("The password was changed successfully!", Site.Fetch(session, "/Authentication/ChangePassword", SiteFixture.Form("UserID", userID, "CurentPassword", temporary, "Password", "Changed0ne")))
+        SignIn(logon, "Changed0ne")
+    End Sub
+
+    <Fact>
+    Public Sub ATextIsSentThroughTheGatewayAndItsStatusCallbackUpdatesIt()
+        Dim phone = "555" & New Random().Next(2000000, 9999999).ToString()
+        Dim familyID = NewFamily(phone, 1)
+        Dim message = "Hello " & TestData.UniqueText()
+        Assert.Contains("""validConfig"":1", Site.Post("/Utilities/SMSUtility/SendSMS", "ObjectTypeID", "0", "IDs", familyID & "-02,", "Message", message))
+        Assert.Equal(1L, Sql("SELECT count(*) FROM ""tblSMSSend"" WHERE ""ObjectID"" = @p0 AND ""Message"" = @p1", familyID, message))
+        ' The gateway reports the delivery to SendStatus a moment after it answers.
+        Dim status As Object = Nothing
+        For i = 1 To 40
+            status = Sql("SELECT ""StatusID"" FROM ""tblSMSLog"" WHERE ""PhoneNumber"" = @p0 AND ""UserID"" = 1", phone)
+            If status IsNot Nothing AndAlso Not IsDBNull(status) Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        Assert.Equal(3, CInt(status))
+    End Sub
+
+    <Fact>
+    Public Sub AStopReplyTurnsOffTextsToThatPhone()
+        Dim phone = "555" & New Random().Next(2000000, 9999999).ToString()
+        Dim familyID = NewFamily(phone, 1)
+        Dim reply = "{""results"":[{""from"":""1" & phone & """,""to"":""15550000000"",""integrationType"":""SMS"",""text"":""STOP"",""keyword"":""STOP""," &
+                    """receivedAt"":""2026-12-01T10:00:00"",""smsCount"":1,""callbackData"":""reply" & phone & """}]}"
+        Site.Fetch(New CookieContainer, "/Utilities/SMSReceiveUtility/ReceiveSMS", reply)
+        Assert.False(CBool(Sql("SELECT ""ReceiveTextMessages"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", familyID)))
+        Assert.Equal(1L, Sql("SELECT count(*) FROM ""tblSMSResponse"" WHERE ""PhoneNumber"" = @p0 AND ""StopSMS""", phone))
+    End Sub
+
+    <Fact>
+    Public Sub AStage1SheetIsImportedAndASheetWithARefusedRowIsNot()
+        Dim good = "C" & TestData.UniqueText()
+        Dim bad = "C" & TestData.UniqueText()
+        Assert.Contains("File was successfully uploaded.", Upload("/Utilities/Stage1Invoicing/Upload", Sheet({"CaseNumber", "ParticipantLastName", "StartDate", "Amount"}, {good, "Smith", "2026-11-01", "125.50"})))
+        Assert.Equal(1L, Sql("SELECT count(*) FROM ""tblStage1Invoicing"" WHERE ""CaseNumber"" = @p0 AND ""Amount"" = 125.5", good))
+        Assert.Contains("Error uploading file.", Upload("/Utilities/Stage1Invoicing/Upload", Sheet({"CaseNumber", "StartDate"}, {bad, "not a date"})))
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tblStage1Invoicing"" WHERE ""CaseNumber"" = @p0", bad))
+    End Sub
+
+    <Fact>
+    Public Sub SystemOptionsAreUpdatedAndAudited()
+        Try
+            Dim page = Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "PasswordExpirationDays", "45")
+            Assert.Contains("The option was successfully updated!", page)
+            Assert.Contains("value=""45""", page)
+            Assert.True(CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""AuditLogDetail"" LIKE 'PasswordExpirationDays: Old - %, New - 45'")) > 0)
+        Finally
+            Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "PasswordExpirationDays", "0")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ACustomPropertyIsAddedToAControl()
+        Dim controlName = "Control" & TestData.UniqueText()
+        Dim controlID = CInt(Sql("INSERT INTO ""tlkpObjectControl"" (""ObjectID"", ""ControlName"", ""ControlAlias"", ""CARENETControlName"") " &
+                                 "SELECT ""ObjectID"", @p0, @p0, @p0 FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'ChildForm' RETURNING ""ObjectControlID""", controlName))
+        ' Property IDs 1, 4, 5 and 7 take another of the posted values: this one is above them.
+        Dim propertyID = CInt(Sql("INSERT INTO ""tlkpProperty"" (""PropertyID"", ""PropertyType"", ""PropertyName"", ""PropertyAlias"") " &
+                                  "SELECT greatest(max(""PropertyID""), 10) + 1, 1, @p0, @p0 FROM ""tlkpProperty"" RETURNING ""PropertyID""", "Label" & controlName))
+        Assert.Contains(controlName, Site.GetPage("/Utilities/CustomProperties/GetObjectControlsForObject?ObjectControlID=" & Sql("SELECT ""ObjectID"" FROM ""tlkpObjectControl"" WHERE ""ObjectControlID"" = @p0", controlID).ToString()))
+        Site.Post("/Utilities/CustomProperties/Create?ObjectControlID=" & controlID, "PropertyID", propertyID.ToString(), "PropertyValue", "Shown label", "PropertyValue", "True")
+        Assert.Contains("Shown label", Site.GetPage("/Utilities/CustomProperties/ListContent?objectControlID=" & controlID))
+    End Sub
+
+    <Fact>
+    Public Sub FamiliesMoveFromOneSpecialistToAnother()
+        Dim familyID = NewFamily(Nothing, 1)
+        Dim fromID = NewSpecialist()
+        Dim toID = NewSpecialist()
+        Sql("INSERT INTO ""tlnkFamilySpecialist"" (""FamilyID"", ""SpecialistID"", ""PrimarySpecialist"") VALUES (@p0, @p1, true)", familyID, fromID)
+        Assert.Contains("""ID"":" & familyID, Site.GetPage("/Utilities/SpecialistTransfer/ReinitializeFamilyList?SpecialistID=" & fromID & "&TermOption=0&TermDate=&TypeID=1"))
+        Assert.Equal("True", Site.Post("/Utilities/SpecialistTransfer/Transfer", "FromSpecialist", fromID.ToString(), "ToSpecialist", toID.ToString(), "IDs", familyID.ToString(), "TypeID", "1"))
+        Assert.Equal(toID, CInt(Sql("SELECT ""SpecialistID"" FROM ""tlnkFamilySpecialist"" WHERE ""FamilyID"" = @p0", familyID)))
+    End Sub
+
+    <Fact>
+    Public Sub ChildrenMoveFromOneProgramToAnother()
+        Dim childID = TestData.NextID("ChildID")
+        Dim fromID = TestData.NextID("ProgramID")
+        Dim toID = TestData.NextID("ProgramID")
+        Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
+        Sql("INSERT INTO ""tblProgramTransfer"" (""UserID"", ""ProgramIDOriginal"", ""ProgramIDNew"") VALUES (1, @p0, @p1)", fromID, toID)
+        Try
+            Assert.Contains("""result"":true", Site.Post("/Utilities/ProgramTransfer/Transfer", "EffectiveDate", "2026-12-01", "IncludeFuture", "false"))
+        Finally
+            Sql("DELETE FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
+        End Try
+        Assert.Equal(New Date(2026, 11, 30), CDate(Sql("SELECT ""StopDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, fromID)))
+        Assert.Equal(New Date(2026, 12, 1), CDate(Sql("SELECT ""StartDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, toID)))
+    End Sub
+
+    <Fact>
+    Public Sub ADivisionsFamilyFeesAreArchived()
+        Dim divisionID = TestData.NextID("DivisionID")
+        Dim familyID = NewFamily(Nothing, divisionID)
+        Sql("INSERT INTO ""tblARLedger"" (""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
+            "VALUES (1, 1, '2020-03-01', @p0, 10, 1, 1, false)", familyID)
+        Site.Post("/Utilities/ArchiveUtilities/ArchiveFamilyFee", "DivisionID", divisionID.ToString(), "InvoiceDate", "2020-12-31")
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", familyID))
+        Assert.Equal(1L, Sql("SELECT count(*) FROM ""tarcARLedger"" WHERE ""FamilyID"" = @p0", familyID))
+    End Sub
+
+    <Fact>
+    Public Sub ProviderPaymentQueueLocksAreCleared()
+        Dim queueID = Sql("INSERT INTO ""tblProviderPaymentQueue"" (""QueueSubmissionDate"", ""UserID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", " &
+                          """StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", " &
+                          """OnHold"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""LockedUserID"") " &
+                          "VALUES (now(), 1, 1, 1, 1, 1, now(), now(), 1, 1, 1, 0, 0, 0, false, false, false, false, false, false, false, 1) RETURNING ""QueueID""")
+        Assert.Contains("Clear locks", Site.GetPage("/Utilities/ClearPPQLocks"))
+        Site.Post("/Utilities/ClearPPQLocks/ClearPPQLocks")
+        Assert.True(IsDBNull(Sql("SELECT ""LockedUserID"" FROM ""tblProviderPaymentQueue"" WHERE ""QueueID"" = @p0", queueID)))
+    End Sub
+
+    <Fact>
+    Public Sub AComplianceTaskBatchReachesTheDivisionsFamilies()
+        Dim divisionID = TestData.NextID("DivisionID")
+        Dim familyID = NewFamily(Nothing, divisionID)
+        Dim taskID = Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('Recertify', true, false, false) RETURNING ""ComplianceTaskID""").ToString()
+        Assert.Contains("""result"":true", Site.Post("/Utilities/ComplianceBatch/CreateBatch", "DivisionID", divisionID.ToString(), "ComplianceTaskID", taskID,
+                        "ComplianceTypeID", "", "SpecialistID", "", "DueDate", "2027-01-31", "TermDenied", "0", "EffectiveDate", "2026-12-01",
+                        "ScheduleDateFrom", "", "SchedudleDateTo", "", "ProviderID", "", "ProviderTypeID", "", "SpecialistAssignedID", "0"))
+        Assert.Equal(1L, Sql("SELECT count(*) FROM ""tblFamilyCompliance"" c JOIN ""tblFamilyComplianceTask"" t USING (""FamilyComplianceID"") " &
+                             "WHERE c.""FamilyID"" = @p0 AND t.""ComplianceTaskID"" = @p1", familyID, CInt(taskID)))
+    End Sub
+
+    <Fact>
+    Public Sub SchedulesInTheProjectionYearAreMarkedForTheProjection()
+        Dim scheduleID = TestData.NextID("ScheduleID")
+        Sql("INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""StartDate"", ""PrimaryProvider"", ""IncludeInProjection"", ""IncludeInFamilyFee"", " &
+            """PayFamily"", ""Related"", ""SiblingDiscount"", ""PayActual"", ""PayEnrolled"", ""Premium"", ""SpecialNeedsRMRMultiplier"", ""UseCurrentDate"", ""EntryDate"", ""AgeGroupID"") " &
+            "VALUES (@p0, 1, 1, (SELECT ""OptionValue""::date FROM ""tlkpOption"" WHERE ""OptionName"" = 'ProjectionStart'), false, false, false, false, false, false, false, false, false, false, false, now(), 1)", scheduleID)
+        Site.Post("/Utilities/UpdateUtilities/UpdateIncludeInProjection")
+        Assert.True(CBool(Sql("SELECT ""IncludeInProjection"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0", scheduleID)))
+    End Sub
+
+    <Fact>
+    Public Sub A9600ApplicationInTheQueueIsSigned()
+        Dim familyID = NewFamily(Nothing, 1)
+        Dim reportID = CInt(Sql("INSERT INTO ""tbl9600Report"" (""FamilyID"", ""EffectiveDate"") VALUES (@p0, '2026-12-01') RETURNING ""9600ReportID""", familyID))
+        Assert.Contains("SignatureCriteriaForm/" & reportID, Site.GetPage("/Utilities/Family9600SignatureQueue"))
+        Assert.Contains("Success", Site.Post("/Utilities/Family9600SignatureQueue/SaveSignature", "ReportID", reportID.ToString(), "Signature", "signed"))
+        Assert.Equal("signed", Sql("SELECT ""Image"" FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0", reportID))
+    End Sub
+
+    <Fact>
+    Public Sub The8501QueueListsItsForms()
+        Dim familyID = NewFamily(Nothing, 1)
+        Dim queueID = Sql("INSERT INTO ""tblFENVARIO8501Queue"" (""FamilyID"", ""EffectiveDate"") VALUES (@p0, '2026-12-01') RETURNING ""8501QueueID""", familyID)
+        Assert.Contains("SignatureCriteriaForm/" & queueID.ToString(), Site.GetPage("/Utilities/_8501Queue"))
+    End Sub
+
+    <Fact>
+    Public Sub TheDocumentationPagesAndGuidesOpen()
+        Assert.Contains("UI helper reference", Site.GetPage("/Documentation/Home"))
+        Assert.Equal("%PDF", Encoding.ASCII.GetString(Site.FetchBytes(Site.Cookies, "/Documentation/Home/InitialCheckoutPDF", Nothing), 0, 4))
+    End Sub
+
+    ' ---- helpers ----
+
+    ''' <summary>A user made on the Utilities user screen, with password Passw0rd1; its logon.</summary>
+    Private Function NewUser(groupID As Integer, email As String) As String
+        Dim logon = "user" & TestData.UniqueText()
+        Dim page = Site.Post("/Utilities/User/Create", "Logon", logon, "Email", email, "FirstName", "Test", "LastName", logon, "GroupID", groupID.ToString(),
+                             "DivisionID", "1", "DivisionAdmin", "false", "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false",
+                             "SMSCaseloadOnly", "false", "Password", "Passw0rd1")
+        Assert.Contains("<h2>User " & logon & "</h2>", page)
+        Return logon
+    End Function
+
+    ''' <summary>A session of the user signed in through the login page.</summary>
+    Private Function SignIn(logon As String, password As String) As CookieContainer
+        Dim session As New CookieContainer
+        Dim login = Site.Fetch(session, "/Authentication/Login", Nothing)
+        Dim body = SiteFixture.SignInForm(login, password).Replace("username=" & SiteFixture.AdminLogon, "username=" & logon)
+        Assert.Contains("<h2>Dashboard</h2>", Site.Fetch(session, "/Authentication/Login", body))
+        Return session
+    End Function
+
+    ''' <summary>A family taking texts at the given cell phone (none when Nothing); its ID.</summary>
+    Private Function NewFamily(cellPhone As String, divisionID As Integer) As Integer
+        Dim familyID = TestData.NextID("FamilyID")
+        Sql("INSERT INTO ""tblFamily"" (""FamilyID"", ""WaiveFee"", ""Spanish"", ""SingleParent"", ""Paperless"", ""DivisionID"", ""SSNConsent"", ""Certified"", ""OnAid"", " &
+            """NoLongerOnAid"", ""TwoParent"", ""SecondaryAddSMS"", ""PrimaryAddSMS"", ""PrimaryFirstName"", ""PrimaryLastName"", ""PrimaryCellPhone"", ""ReceiveTextMessages"") " &
+            "VALUES (@p0, false, false, false, false, @p1, false, false, false, false, false, false, true, 'Test', @p2, @p3, true)",
+            familyID, divisionID, "Family" & familyID, If(cellPhone, CObj(DBNull.Value)))
+        Return familyID
+    End Function
+
+    Private Function NewSpecialist() As Integer
+        Return CInt(Sql("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""Active"") VALUES ('Test', @p0, true) RETURNING ""SpecialistID""", TestData.UniqueText()))
+    End Function
+
+    ''' <summary>Runs SQL on the database with its values as parameters @p0, @p1 ...; the first value it returns.</summary>
+    Private Shared Function Sql(text As String, ParamArray values() As Object) As Object
+        Using db As New CAREEntities
+            Dim connection = CType(db.Connection, EntityConnection).StoreConnection
+            connection.Open()
+            Using command = connection.CreateCommand()
+                command.CommandText = text
+                For i = 0 To values.Length - 1
+                    Dim parameter = command.CreateParameter()
+                    parameter.ParameterName = "p" & i
+                    parameter.Value = values(i)
+                    command.Parameters.Add(parameter)
+                Next
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>An .xlsx of the header row and the data rows.</summary>
+    Private Shared Function Sheet(ParamArray rows()() As String) As Byte()
+        Using package As New ExcelPackage
+            Dim worksheet = package.Workbook.Worksheets.Add("Sheet1")
+            For r = 0 To rows.Length - 1
+                For c = 0 To rows(r).Length - 1
+                    worksheet.Cells(r + 1, c + 1).Value = rows(r)(c)
+                Next
+            Next
+            Return package.GetAsByteArray()
+        End Using
+    End Function
+
+    ''' <summary>POSTs the file as the form field FileUpload1 in the administrator's session; the page.</summary>
+    Private Function Upload(path As String, file As Byte()) As String
+        Dim boundary = "----care" & TestData.UniqueText()
+        Dim request = CType(WebRequest.Create("http://127.0.0.1:" & SiteFixture.Port & path), HttpWebRequest)
+        request.CookieContainer = Site.Cookies
+        request.Method = "POST"
+        request.ContentType = "multipart/form-data; boundary=" & boundary
+        Using body As New MemoryStream
+            Dim head = Encoding.ASCII.GetBytes("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""FileUpload1""; filename=""sheet.xlsx""" & vbCrLf &
+                                               "Content-Type: application/octet-stream" & vbCrLf & vbCrLf)
+            Dim tail = Encoding.ASCII.GetBytes(vbCrLf & "--" & boundary & "--" & vbCrLf)
+            body.Write(head, 0, head.Length) : body.Write(file, 0, file.Length) : body.Write(tail, 0, tail.Length)
+            Using stream = request.GetRequestStream()
+                body.WriteTo(stream)
+            End Using
+        End Using
+        Using response = request.GetResponse(), reader As New StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+End Class
