@@ -169,21 +169,21 @@ LANGUAGE sql AS $$
 $$;
 
 -- The families still to move (not yet assigned) and those moved to the new specialist in this session.
-CREATE OR REPLACE FUNCTION "SpecialistTransferList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
+CREATE OR REPLACE FUNCTION "SpecialistTransferFamilies"(userID integer, typeID integer, assigned boolean)
 RETURNS TABLE ("ID" integer, "Name" text)
 LANGUAGE sql STABLE AS $$
     SELECT t."FamilyID", concat_ws(', ', f."PrimaryLastName", f."PrimaryFirstName") FROM "tblSpecialistTransfer" t
     JOIN "tblFamily" f ON f."FamilyID" = t."FamilyID"
-    WHERE t."UserID" = "criUserID" AND NOT t."Assigned" AND t."TypeID" = coalesce("criTypeID", 1) ORDER BY 2
+    WHERE t."UserID" = userID AND t."Assigned" = assigned AND t."TypeID" = coalesce(typeID, 1) ORDER BY 2
 $$;
+
+CREATE OR REPLACE FUNCTION "SpecialistTransferList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "Name" text)
+LANGUAGE sql STABLE AS $$ SELECT * FROM "SpecialistTransferFamilies"("criUserID", "criTypeID", false) $$;
 
 CREATE OR REPLACE FUNCTION "SpecialistAssignedList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Name" text)
-LANGUAGE sql STABLE AS $$
-    SELECT t."FamilyID", concat_ws(', ', f."PrimaryLastName", f."PrimaryFirstName") FROM "tblSpecialistTransfer" t
-    JOIN "tblFamily" f ON f."FamilyID" = t."FamilyID"
-    WHERE t."UserID" = "criUserID" AND t."Assigned" AND t."TypeID" = coalesce("criTypeID", 1) ORDER BY 2
-$$;
+LANGUAGE sql STABLE AS $$ SELECT * FROM "SpecialistTransferFamilies"("criUserID", "criTypeID", true) $$;
 
 -- Moves the listed families (comma-separated IDs) from one specialist to the other.
 CREATE OR REPLACE FUNCTION "TransferSpecialist_Transfer"("criSpecialistFrom" integer DEFAULT NULL, "criSpecialistTo" integer DEFAULT NULL,
