@@ -244,6 +244,15 @@ Public Class UtilitiesScreenTests
         Assert.Equal("%PDF", Encoding.ASCII.GetString(Site.FetchBytes(Site.Cookies, "/Documentation/Home/InitialCheckoutPDF", Nothing), 0, 4))
     End Sub
 
+    <Fact>
+    Public Sub ARecordsUpdateActivityNamesWhoEnteredIt()
+        Dim familyID = NewFamily(Nothing, 1)
+        Sql("UPDATE ""tblFamily"" SET ""EntryUserID"" = 1, ""EntryDate"" = '2026-12-01 09:30' WHERE ""FamilyID"" = @p0", familyID)
+        Dim page = Site.GetPage("/CaseManagement/Family/ViewUpdateActivity?lngID=" & familyID)
+        Assert.Contains("<td>" & Sql("SELECT concat_ws(' ', ""FirstName"", ""LastName"") FROM ""tlkpUser"" WHERE ""UserID"" = 1").ToString(), page)
+        Assert.Contains("12/1/2026", page)
+    End Sub
+
     ' ---- helpers ----
 
     ''' <summary>A user made on the Utilities user screen, with password Passw0rd1; its logon.</summary>

@@ -458,3 +458,41 @@ LANGUAGE sql AS $$
         "criDueDate", "criTermDenied", "criEffectiveDate", "criScheduleDateFrom", "criScheduleDateTo", "criProviderID",
         "criProviderTypeID", "criSpecialistAssignedID", "criUserID")
 $$;
+
+-- "View update activity" of a record (SecureRepository.ViewUpdateActivity): who entered and last updated the row of
+-- criTable whose criField is criID (its EntryUserID/EntryDate/UpdateUserID/UpdateDate, where the table has them), and
+-- the latest audit log entry for that record (tblAuditLog's column of the same name).
+CREATE OR REPLACE FUNCTION "ViewActivity"("criTable" text DEFAULT NULL, "criField" text DEFAULT NULL, "criID" integer DEFAULT NULL)
+RETURNS TABLE ("InsertUser" text, "EntryDate" timestamp, "UpdateUser" text, "UpdateDate" timestamp, "AuditDate" timestamp,
+    "AuditUser" text, "AuditDetail" text)
+LANGUAGE plpgsql STABLE AS $$
+DECLARE
+    r jsonb;
+BEGIN
+    EXECUTE format('SELECT to_jsonb(t) FROM %I t WHERE %I = $1', "criTable", "criField") INTO r USING "criID";
+    IF r IS NULL THEN RETURN; END IF;
+    RETURN QUERY
+    SELECT (SELECT concat_ws(' ', u."FirstName", u."LastName") FROM "tlkpUser" u WHERE u."UserID" = (r->>'EntryUserID')::integer),
+           (r->>'EntryDate')::timestamp,
+           (SELECT concat_ws(' ', u."FirstName", u."LastName") FROM "tlkpUser" u WHERE u."UserID" = (r->>'UpdateUserID')::integer),
+           (r->>'UpdateDate')::timestamp,
+           a."AuditLogDate", concat_ws(' ', au."FirstName", au."LastName"), a."AuditLogDetail"
+    FROM (SELECT 1) one
+    LEFT JOIN LATERAL (SELECT l.* FROM "tblAuditLog" l WHERE to_jsonb(l)->>"criField" = "criID"::text
+                       ORDER BY l."AuditLogDate" DESC, l."AuditLogID" DESC LIMIT 1) a ON true
+    LEFT JOIN "tlkpUser" au ON au."UserID" = a."UserID";
+END
+$$;
+
+-- The latest audited change of a schedule's details: a detail that gives the new values, then "PRIOR" and the old.
+CREATE OR REPLACE FUNCTION "ViewActivity_ScheduleDetail"("criID" integer DEFAULT NULL)
+RETURNS TABLE ("AuditLogDate" timestamp, "Action" text, "Detail" text, "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."AuditLogDate", a."AuditLogAction", l."AuditLogDetail", u."FirstName", u."LastName"
+    FROM "tblAuditLog" l
+    JOIN "tlkpAuditLogItem" i ON i."AuditLogItemID" = l."AuditLogItemID" AND i."CARENETEntityName" = 'ScheduleDetail'
+    JOIN "tlkpAuditLogAction" a ON a."AuditLogActionID" = l."AuditLogActionID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+    WHERE l."ScheduleID" = "criID" AND l."AuditLogDetail" LIKE '%PRIOR%'
+    ORDER BY l."AuditLogDate" DESC, l."AuditLogID" DESC LIMIT 1
+$$;
