@@ -213,13 +213,20 @@ Public Class UtilitiesScreenTests
     End Sub
 
     <Fact>
-    Public Sub SchedulesInTheProjectionYearAreMarkedForTheProjection()
+    Public Sub UpdatesMarkTheProjectionYearsSchedulesAndRerankFamilyFees()
         Dim scheduleID = TestData.NextID("ScheduleID")
         Sql("INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""StartDate"", ""PrimaryProvider"", ""IncludeInProjection"", ""IncludeInFamilyFee"", " &
             """PayFamily"", ""Related"", ""SiblingDiscount"", ""PayActual"", ""PayEnrolled"", ""Premium"", ""SpecialNeedsRMRMultiplier"", ""UseCurrentDate"", ""EntryDate"", ""AgeGroupID"") " &
             "VALUES (@p0, 1, 1, (SELECT ""OptionValue""::date FROM ""tlkpOption"" WHERE ""OptionName"" = 'ProjectionStart'), false, false, false, false, false, false, false, false, false, false, false, now(), 1)", scheduleID)
         Site.Post("/Utilities/UpdateUtilities/UpdateIncludeInProjection")
         Assert.True(CBool(Sql("SELECT ""IncludeInProjection"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0", scheduleID)))
+
+        Dim familyID = NewFamily(Nothing, 1)
+        Sql("INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""Percentile"", ""Rank"") VALUES ('1990-07-01', 3, 0, 0, 1), ('1990-07-01', 3, 3000, 10, 2)")
+        Sql("INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""Size"", ""IncomeTotal"", ""FamilyFeeType"", ""WaiveFee"", " &
+            """WaiveFoodProgramEligibility"", ""InitialStateMedian"") VALUES (@p0, 1, '1990-01-01', 3, 3500, 1, false, false, false)", familyID)
+        Site.Post("/Utilities/UpdateUtilities/UpdateFamilyFee", "EffectiveDate", "1990-12-01")
+        Assert.Equal(2, CInt(Sql("SELECT ""Rank"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = @p0 AND ""EffectiveDate"" = '1990-12-01'", familyID)))
     End Sub
 
     <Fact>

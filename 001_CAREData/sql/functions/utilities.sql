@@ -496,3 +496,30 @@ LANGUAGE sql STABLE AS $$
     WHERE l."ScheduleID" = "criID" AND l."AuditLogDetail" LIKE '%PRIOR%'
     ORDER BY l."AuditLogDate" DESC, l."AuditLogID" DESC LIMIT 1
 $$;
+
+-- Family fees on a new fee schedule: each family active on criEffectiveDate whose latest income/fee history row
+-- began before it gets a new row from that date with the same income and size, ranked on the fee schedule
+-- (tsysFamilyFee) in effect then: the schedule row of its size with the highest income not above its own.
+CREATE OR REPLACE FUNCTION "spUpdateFamilyFees"("criEffectiveDate" timestamp DEFAULT NULL) RETURNS void
+LANGUAGE sql AS $$
+    WITH schedule AS (
+        SELECT max(s."EffectiveDate") AS "EffectiveDate" FROM "tsysFamilyFee" s WHERE s."EffectiveDate" <= "criEffectiveDate"
+    ), latest AS (
+        SELECT DISTINCT ON (h."FamilyID") h.* FROM "tblFamilyIncomeFeeHistory" h JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+        WHERE h."EffectiveDate" <= "criEffectiveDate" AND (f."TermDate" IS NULL OR f."TermDate" >= "criEffectiveDate")
+        ORDER BY h."FamilyID", h."EffectiveDate" DESC, h."IncomeFeeID" DESC
+    )
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "FoodProgramCertDate",
+        "Rank", "Size", "Percentile", "IncomeTotal", "FamilyFeeType", "FoodProgramSize", "FoodProgramIncomeTotal", "WaiveFee",
+        "WaiveFoodProgramEligibility", "EntryUserID", "EntryDate", "InitialStateMedian", "NewFamilyFeeSchedule", "FamilyFeeScheduleDate",
+        "Report801Aand801BSize")
+    SELECT l."FamilyID", l."IncomeAssessment", "criEffectiveDate", "criEffectiveDate", l."FoodProgramCertDate", r."Rank", l."Size",
+        r."Percentile", l."IncomeTotal", l."FamilyFeeType", l."FoodProgramSize", l."FoodProgramIncomeTotal", l."WaiveFee",
+        l."WaiveFoodProgramEligibility", nullif(current_setting('care.user_id', true), '')::integer, localtimestamp,
+        l."InitialStateMedian", true, sc."EffectiveDate", l."Report801Aand801BSize"
+    FROM latest l CROSS JOIN schedule sc
+    CROSS JOIN LATERAL (SELECT s."Rank", s."Percentile" FROM "tsysFamilyFee" s
+                        WHERE s."EffectiveDate" = sc."EffectiveDate" AND s."FamilySize" = l."Size" AND s."FamilyIncome" <= coalesce(l."IncomeTotal", 0)
+                        ORDER BY s."FamilyIncome" DESC LIMIT 1) r
+    WHERE l."EffectiveDate" < "criEffectiveDate"
+$$;
