@@ -90,7 +90,11 @@ Public Class PgMembershipProvider
         Dim row = FindRow(username)
         If row Is Nothing Then Throw New ProviderException("The user was not found.")
         If row("IsLockedOut") Then Throw New MembershipPasswordException("The user is locked out.")
-        Dim password As String = Membership.GeneratePassword(Math.Max(8, minLength), minNonAlphanumeric)
+        ' As SqlMembershipProvider does, a password that request validation would refuse (Mono's generator allows them) is drawn again.
+        Dim password As String
+        Do
+            password = Membership.GeneratePassword(Math.Max(8, minLength), minNonAlphanumeric)
+        Loop While System.Text.RegularExpressions.Regex.IsMatch(password, "<[a-zA-Z!/?]|&#")
         SetPassword(row("UserId"), password)
         Return password
     End Function
