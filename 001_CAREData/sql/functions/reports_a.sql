@@ -1139,3 +1139,175 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
     GROUP BY x."ChildID" ORDER BY 3, 2
 $$;
+
+-- CCB-18 items: the children and families of the division and program group with a schedule in the month (items 1
+-- and 2), the children who started (3) and those who left (4) in the month, one row per child or family.
+CREATE OR REPLACE FUNCTION "srptCCB18_Detail"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criItem1" boolean DEFAULT false,
+    "criItem2" boolean DEFAULT false, "criItem3" boolean DEFAULT false, "criItem4" boolean DEFAULT false)
+RETURNS TABLE ("Item_SubCategory" integer, "Item_SubCategoryDescription" text, "Item_SubSubCategory" integer,
+               "Item_SubSubCategoryDescription" text, "LineDescription" text, "ItemDescription" text, "ID" integer, "FirstName" text,
+               "LastName" text, "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT DISTINCT c."ChildID", c."FirstName", c."LastName", c."FirstEnrolled", c."TermDate", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp JOIN "tblProgram" p USING ("ProgramID")
+               WHERE cp."ChildID" = c."ChildID" AND p."ProgramGroupID" = "criProgramGroupID"))),
+    i AS (SELECT 1 item, 'Children served'::text d, c."ChildID" id, c."FirstName" fn, c."LastName" ln FROM c
+          UNION SELECT 2, 'Families served', c."FamilyID", c."PrimaryFirstName", c."PrimaryLastName" FROM c
+          UNION SELECT 3, 'Children who started', c."ChildID", c."FirstName", c."LastName" FROM c WHERE c."FirstEnrolled" BETWEEN "criStartDate" AND "criStopDate"
+          UNION SELECT 4, 'Children who left', c."ChildID", c."FirstName", c."LastName" FROM c WHERE c."TermDate" BETWEEN "criStartDate" AND "criStopDate")
+    SELECT i.item, i.d, i.item, i.d, 'Line ' || i.item, i.d, i.id, i.fn, i.ln, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
+           coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
+           coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All')
+    FROM i
+    WHERE NOT (coalesce("criItem1", false) OR coalesce("criItem2", false) OR coalesce("criItem3", false) OR coalesce("criItem4", false))
+       OR (i.item = 1 AND "criItem1") OR (i.item = 2 AND "criItem2") OR (i.item = 3 AND "criItem3") OR (i.item = 4 AND "criItem4")
+    ORDER BY i.item, i.ln, i.fn
+$$;
+
+-- The CCB-18 report: each item's count, with the division's header comments and contact.
+CREATE OR REPLACE FUNCTION "srptCCB18"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("MemberID" integer, "LineDescription" text, "Item_SubCategoryDescription" text, "Item_SubSubCategoryDescription" text,
+               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n.item, 'Line ' || n.item, n.d, coalesce(count(x."ID"), 0)::text, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
+           coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
+           coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All'),
+           h."ContactPerson", h."Comments"
+    FROM (VALUES (1, 'Children served'), (2, 'Families served'), (3, 'Children who started'), (4, 'Children who left')) n(item, d)
+    LEFT JOIN "srptCCB18_Detail"("criStartDate", "criStopDate", "criDivisionID", "criProgramGroupID") x ON x."Item_SubCategory" = n.item
+    LEFT JOIN "tblCCB18_Header" h ON h."DivisionID" = "criDivisionID"
+    GROUP BY n.item, n.d, h."ContactPerson", h."Comments" ORDER BY n.item
+$$;
+
+-- Immunizations of the children enrolled in the period: doses per vaccine (codes POLIO, DTP, MMR, HEPB, HIB, VAR),
+-- exemptions (ExemptReason 1 personal belief, 2 permanent medical, 3 temporary medical, 4 conditional, 5 IEP) and
+-- whether each child has all required doses (3 polio, 4 DTP, 1 MMR, 3 hepatitis B, 1 Hib, 1 varicella).
+CREATE OR REPLACE FUNCTION "rptaImmunizations"(div integer, spec integer, prog integer, prov integer, cls integer, ps timestamp, pe timestamp)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "ProviderID" integer, polio bigint, dtp bigint, mmr bigint, hepb bigint,
+               hib bigint, var bigint, pbe boolean, pme boolean, tme boolean, cond boolean, iep boolean, allreq boolean, overdue boolean)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT DISTINCT ON (c."ChildID") c."ChildID", c."FirstName", c."LastName", c."BirthDate", s."ProviderID"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        WHERE s."StartDate" <= coalesce(pe, 'infinity') AND coalesce(s."StopDate", 'infinity') >= coalesce(ps, '-infinity')
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls)
+          AND (coalesce(prog, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp WHERE cp."ChildID" = c."ChildID" AND cp."ProgramID" = prog))
+          AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+        ORDER BY c."ChildID", s."StartDate" DESC),
+    d AS (SELECT c.*, (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") LIKE 'POLIO%') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) polio,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('DTP', 'DTAP', 'DTD')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) dtp,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") = 'MMR') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) mmr,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('HEPB', 'HEB')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) hepb,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") = 'HIB') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) hib,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('VAR', 'VARICELLA')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) var,
+                 (SELECT array_agg(ci."ExemptReason") FROM "tlnkChildImmunization" ci WHERE ci."ChildID" = c."ChildID" AND ci."ExemptReason" > 0
+                    AND (ci."ExemptStopDate" IS NULL OR ci."ExemptStopDate" >= coalesce(ps, now()))) ex
+          FROM c)
+    SELECT d."ChildID", d."FirstName", d."LastName", d."ProviderID", d.polio, d.dtp, d.mmr, d.hepb, d.hib, d.var,
+           1 = ANY (coalesce(d.ex, '{}')), 2 = ANY (coalesce(d.ex, '{}')), 3 = ANY (coalesce(d.ex, '{}')), 4 = ANY (coalesce(d.ex, '{}')),
+           5 = ANY (coalesce(d.ex, '{}')), d.polio >= 3 AND d.dtp >= 4 AND d.mmr >= 1 AND d.hepb >= 3 AND d.hib >= 1 AND d.var >= 1,
+           NOT (d.polio >= 3 AND d.dtp >= 4 AND d.mmr >= 1 AND d.hepb >= 3 AND d.hib >= 1 AND d.var >= 1) AND d.ex IS NULL
+    FROM d
+$$;
+
+-- The annual immunization report: per provider the children, those fully immunized, exempt, overdue and missing
+-- each vaccine, and the children by number of doses of each.
+CREATE OR REPLACE FUNCTION "srptAnnualImmunization"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("AgencyProviderName" text, "AgencyProviderAddress" text, "AgencyProviderCity" text, "AgencyProviderCounty" text,
+               "AgencyProviderZipCode" text, "AgencyProviderPhone" text, "LicenceNo" text, "private" boolean, "TotalChildren" bigint,
+               "TotalChildrenWithAllVac" bigint, "TotalPBE" bigint, "TotalPME" bigint, "TotalTME" bigint, "TotalCond" bigint, "TotalIEP" bigint,
+               "TotalOverdue" bigint, "TotalChildrenMissingVac" bigint, "ChildrenMissingPolio" bigint, "ChildrenMissingDTP" bigint,
+               "ChildrenMissingMMR" bigint, "ChildrenMissingHep" bigint, "ChildrenMissingHib" bigint, "ChildrenMissingVar" bigint,
+               "ExemptPersonal" bigint, "ExemptPersonalHealthCare" bigint, "ExemptPersonalReligious" bigint, "FollowUpA" bigint, "NoFollowUpB" bigint,
+               "Polio0" bigint, "Polio1" bigint, "Polio2" bigint, "Polio3" bigint, "DTD0" bigint, "DTD1" bigint, "DTD2" bigint, "DTD3" bigint,
+               "DTD4" bigint, "MMR0" bigint, "MMR1" bigint, "HEB0" bigint, "HEB1" bigint, "HEB2" bigint, "HEB3" bigint, "HiB0" bigint,
+               "HiB1" bigint, "Varicella0" bigint, "Varicella1" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."Address1", p."City", NULL::text, p."ZipCode", p."Phone", p."LicenseNoPreSchool", NOT p."AgencyOwnedCenter",
+           count(*), count(*) FILTER (WHERE x.allreq), count(*) FILTER (WHERE x.pbe), count(*) FILTER (WHERE x.pme), count(*) FILTER (WHERE x.tme),
+           count(*) FILTER (WHERE x.cond), count(*) FILTER (WHERE x.iep), count(*) FILTER (WHERE x.overdue), count(*) FILTER (WHERE NOT x.allreq),
+           count(*) FILTER (WHERE x.polio < 3), count(*) FILTER (WHERE x.dtp < 4), count(*) FILTER (WHERE x.mmr < 1), count(*) FILTER (WHERE x.hepb < 3),
+           count(*) FILTER (WHERE x.hib < 1), count(*) FILTER (WHERE x.var < 1), count(*) FILTER (WHERE x.pbe), count(*) FILTER (WHERE x.pme),
+           count(*) FILTER (WHERE x.pbe AND x.pme), count(*) FILTER (WHERE x.cond OR x.tme), count(*) FILTER (WHERE x.overdue),
+           count(*) FILTER (WHERE x.polio = 0), count(*) FILTER (WHERE x.polio = 1), count(*) FILTER (WHERE x.polio = 2), count(*) FILTER (WHERE x.polio >= 3),
+           count(*) FILTER (WHERE x.dtp = 0), count(*) FILTER (WHERE x.dtp = 1), count(*) FILTER (WHERE x.dtp = 2), count(*) FILTER (WHERE x.dtp = 3),
+           count(*) FILTER (WHERE x.dtp >= 4), count(*) FILTER (WHERE x.mmr = 0), count(*) FILTER (WHERE x.mmr >= 1),
+           count(*) FILTER (WHERE x.hepb = 0), count(*) FILTER (WHERE x.hepb = 1), count(*) FILTER (WHERE x.hepb = 2), count(*) FILTER (WHERE x.hepb >= 3),
+           count(*) FILTER (WHERE x.hib = 0), count(*) FILTER (WHERE x.hib >= 1), count(*) FILTER (WHERE x.var = 0), count(*) FILTER (WHERE x.var >= 1)
+    FROM "rptaImmunizations"("criDivisionID", "criSpecialistID", "criProgramID", "criProviderID", "criClassroomID", "criStartDate", "criStopDate") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    GROUP BY p."ProviderID" ORDER BY p."ProviderName"
+$$;
+
+-- The worksheet: one row per child with the vaccines missing and the exemptions, and the totals.
+CREATE OR REPLACE FUNCTION "srptAnnualImmunizationWorksheet"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "private" boolean, "AllReqVac" boolean, "NOTALLPolio" boolean,
+               "NOTAllDTD" boolean, "NOTAllMMR" boolean, "NOTAllHep" boolean, "NOTAllHib" boolean, "NOTAllVAR" boolean, "PBE" boolean,
+               "PME" boolean, "TME" boolean, "Cond" boolean, "IEP" boolean, "OverDue" boolean, "TotalChildren" bigint, "TotalReqVac" bigint,
+               "TotalPolio" bigint, "TotalDTP" bigint, "TotalMMR" bigint, "TotalHepB" bigint, "TotalHib" bigint, "TotalVAR" bigint,
+               "TotalPBE" bigint, "TotalPME" bigint, "TotalTME" bigint, "TotalCond" bigint, "TotalIEP" bigint, "TotalOverdue" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildID", x."LastName", x."FirstName", NOT p."AgencyOwnedCenter", x.allreq, x.polio < 3, x.dtp < 4, x.mmr < 1, x.hepb < 3,
+           x.hib < 1, x.var < 1, x.pbe, x.pme, x.tme, x.cond, x.iep, x.overdue, count(*) OVER (), count(*) FILTER (WHERE x.allreq) OVER (),
+           count(*) FILTER (WHERE x.polio < 3) OVER (), count(*) FILTER (WHERE x.dtp < 4) OVER (), count(*) FILTER (WHERE x.mmr < 1) OVER (),
+           count(*) FILTER (WHERE x.hepb < 3) OVER (), count(*) FILTER (WHERE x.hib < 1) OVER (), count(*) FILTER (WHERE x.var < 1) OVER (),
+           count(*) FILTER (WHERE x.pbe) OVER (), count(*) FILTER (WHERE x.pme) OVER (), count(*) FILTER (WHERE x.tme) OVER (),
+           count(*) FILTER (WHERE x.cond) OVER (), count(*) FILTER (WHERE x.iep) OVER (), count(*) FILTER (WHERE x.overdue) OVER ()
+    FROM "rptaImmunizations"("criDivisionID", "criSpecialistID", "criProgramID", "criProviderID", "criClassroomID", "criStartDate", "criStopDate") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY x."LastName", x."FirstName"
+$$;
+
+-- Agency voucher summary: the payments (vouchers) that the criteria select, summed per provider (Grouping 1),
+-- program (2) or family (3): vouchers, children, the amount in the voucher period and in the fiscal year to the
+-- report date.
+CREATE OR REPLACE FUNCTION "srptAgencyVoucherSummary"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL,
+    "criProviderID" integer DEFAULT 0, "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0,
+    "criBatchIDStart" integer DEFAULT 0, "criBatchIDStop" integer DEFAULT 0, "criVoucherIDStart" integer DEFAULT 0, "criVoucherIDStop" integer DEFAULT 0,
+    "criCheckStart" integer DEFAULT 0, "criCheckStop" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT 0,
+    "criPaymentTypeID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criMethodOfPayment" integer DEFAULT 0, "criGrouping" integer DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("RowID" bigint, "GroupName" text, "Vouchers" bigint, "Children" bigint, "Amount" numeric, "FiscalYearToDate" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT x.*, CASE "criGrouping" WHEN 2 THEN pg."ProgramName" WHEN 3 THEN f."PrimaryLastName" || ' ' || f."PrimaryFirstName" ELSE p."ProviderName" END g,
+               x."LedgerDate" BETWEEN coalesce("criVoucherDateStart", '-infinity') AND coalesce("criVoucherDateStop", 'infinity')
+               AND x."StartDate" <= coalesce("criServDateStop", 'infinity') AND x."StopDate" >= coalesce("criServDateStart", '-infinity') inperiod
+        FROM "rptaPayments"("criDataSource") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = x."ProgramID" LEFT JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        WHERE NOT x."Void" AND (coalesce("criDivisionID", 0) = 0 OR x."DivisionID" = "criDivisionID")
+          AND (coalesce("criProviderID", 0) = 0 OR x."ProviderID" = "criProviderID") AND ("criProviderAPID" IS NULL OR p."ProviderAPID" = "criProviderAPID")
+          AND (coalesce("criProgramID", 0) = 0 OR x."ProgramID" = "criProgramID") AND (coalesce("criProgramGroupID", 0) = 0 OR pg."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criFamilyID", 0) = 0 OR x."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR x."ChildID" = "criChildID")
+          AND (coalesce("criBatchIDStart", 0) = 0 OR x."BatchID" >= "criBatchIDStart") AND (coalesce("criBatchIDStop", 0) = 0 OR x."BatchID" <= "criBatchIDStop")
+          AND (coalesce("criVoucherIDStart", 0) = 0 OR x."VoucherID" >= "criVoucherIDStart") AND (coalesce("criVoucherIDStop", 0) = 0 OR x."VoucherID" <= "criVoucherIDStop")
+          AND (coalesce("criCheckStart", 0) = 0 OR x."WarrantNumber" ~ '^\d+$' AND x."WarrantNumber"::bigint >= "criCheckStart")
+          AND (coalesce("criCheckStop", 0) = 0 OR x."WarrantNumber" ~ '^\d+$' AND x."WarrantNumber"::bigint <= "criCheckStop")
+          AND (coalesce("criUserID", 0) = 0 OR x."UserID" = "criUserID") AND (coalesce("criPaymentTypeID", 0) = 0 OR x."PaymentTypeID" = "criPaymentTypeID")
+          AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+          AND (coalesce("criMethodOfPayment", 0) = 0 OR p."DirectDeposit" = ("criMethodOfPayment" = 2))
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND ("criPayeeStart" IS NULL OR upper(coalesce(p."PayeeName", p."ProviderName")) >= upper("criPayeeStart"))
+          AND ("criPayeeStop" IS NULL OR upper(coalesce(p."PayeeName", p."ProviderName")) <= upper("criPayeeStop") || 'ZZZZZZ')
+          AND ("criControlNumberStart" IS NULL OR x."ControlNumber" >= "criControlNumberStart") AND ("criControlNumberStop" IS NULL OR x."ControlNumber" <= "criControlNumberStop")
+          AND (NOT coalesce("criExcludeGarnishments", false) OR x."ProviderGarnishmentID" IS NULL))
+    SELECT row_number() OVER (ORDER BY l.g), l.g, count(DISTINCT l."VoucherID") FILTER (WHERE l.inperiod), count(DISTINCT l."ChildID") FILTER (WHERE l.inperiod),
+           coalesce(sum(l."Total") FILTER (WHERE l.inperiod), 0),
+           coalesce(sum(l."Total") FILTER (WHERE l."LedgerDate" BETWEEN coalesce("dteProjectionStart", '-infinity') AND coalesce("criReportDate", "dteProjectionStop", 'infinity')), 0)
+    FROM l GROUP BY l.g HAVING bool_or(l.inperiod) ORDER BY l.g
+$$;
