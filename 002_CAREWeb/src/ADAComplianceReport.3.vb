@@ -49,7 +49,7 @@ Partial Public Class ADAComplianceReport
         ' The program-totals subreport gets its own dataset, filled once when the report starts. A
         ' "_UserID" report parameter must exist for this call.
         Me.ADAComplianceReport_TotalByProgram.Report = New ADAComplianceReport_TotalByProgram With {
-            .DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptADACompliance_ProgramTotals", Parameters("_UserID").Value, classroomParams.ToArray),
+            .DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptADACompliance_ProgramTotals", CInt(Parameters("_UserID").Value), classroomParams.ToArray),
             .DataMember = "TableName"
         }
 

@@ -43,6 +43,6 @@ Public Class AttendanceSheetStatusReport
         ' The totals subreport gets its own rows from the stored procedure, using only the "@"
         ' parameters plus the "_UserID" value, so it does not follow the main report's data
         ' source.
-        Me.AttendanceSheetStatusReport_TotalByStatus.Report = New AttendanceSheetStatusReport_TotalByStatus With {.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptTimeSheetStatus_TotalByStatus_CAREnet", Me.Parameters("_UserID").Value, categoryParams.ToArray), .DataMember = "TableName"}
+        Me.AttendanceSheetStatusReport_TotalByStatus.Report = New AttendanceSheetStatusReport_TotalByStatus With {.DataSource = New CAREData.DatabaseUtilities().ExecuteProcedureReturnDataSet("srptTimeSheetStatus_TotalByStatus_CAREnet", CInt(Me.Parameters("_UserID").Value), categoryParams.ToArray), .DataMember = "TableName"}
     End Sub
 End Class

@@ -239,8 +239,8 @@ $$;
 CREATE OR REPLACE FUNCTION "srpt1099MISC"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criProviderNameStart" text DEFAULT NULL, "criProviderNameStop" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT 0,
     "criExcludeGarnishments" boolean DEFAULT false, "criClassificationID" integer DEFAULT 0, "criMinPaymentAmount" numeric DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" smallint DEFAULT 1,
-    "criDataSource" smallint DEFAULT 1, "criUseMainAddress" smallint DEFAULT 1)
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criDataSource" integer DEFAULT 1, "criUseMainAddress" integer DEFAULT 1)
 RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderAPID" text, "TaxID" text,
                "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
                "ProviderTotal" numeric, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text,
@@ -277,8 +277,8 @@ $$;
 CREATE OR REPLACE FUNCTION "sp1099MiscExport"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criProviderNameStart" text DEFAULT NULL, "criProviderNameStop" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT 0,
     "criExcludeGarnishments" boolean DEFAULT false, "criClassificationID" integer DEFAULT 0, "criMinPaymentAmount" numeric DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" smallint DEFAULT 1,
-    "criDataSource" smallint DEFAULT 1, "criUseMainAddress" smallint DEFAULT 1)
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criDataSource" integer DEFAULT 1, "criUseMainAddress" integer DEFAULT 1)
 RETURNS TABLE ("PayerFederalID" text, "PayeeTaxID" text, "PayeeName" text, "Address" text, "City" text, "State" text,
                "ZipCode" text, "Amount" numeric)
 LANGUAGE sql STABLE AS $$
@@ -392,10 +392,10 @@ $$;
 -- A/R aging as of the stop date: each invoice's balance (its charges less its payments) in the bucket of its age.
 CREATE OR REPLACE FUNCTION "srptARAging"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
     "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criARAgingCategory" smallint DEFAULT 0, "criFamilyTermShow" smallint DEFAULT 0,
-    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" smallint DEFAULT 0,
-    "criTANF" smallint DEFAULT 2, "criVoid" smallint DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criLanguage" smallint DEFAULT 2)
+    "criStopDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criARAgingCategory" integer DEFAULT 0, "criFamilyTermShow" integer DEFAULT 0,
+    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" integer DEFAULT 0,
+    "criTANF" integer DEFAULT 2, "criVoid" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criLanguage" integer DEFAULT 2)
 RETURNS TABLE ("GroupBy" text, "GroupByProvider" text, "SpecialistName" text, "ProviderName" text, "ProgramName" text,
                "FamilyID" integer, "FamilyName" text, "PrimaryLastName" text, "PrimaryFirstName" text, "CertStartDate" timestamp,
                "CertStopDate" timestamp, "TermDate" timestamp, "InvoiceID" integer, "InvoiceDate" timestamp, "AmountOwed" numeric,
@@ -435,16 +435,16 @@ $$;
 -- A/R ledger transactions in the period.
 CREATE OR REPLACE FUNCTION "srptARLedgerTransaction"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL,
-    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" smallint DEFAULT 0,
-    "criProviderID" integer DEFAULT NULL, "criPortalPayment" smallint DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criPortalPayment" integer DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
     "criQueueSubmissionStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("SortByProgram" text, "ProgramGroupID" integer, "FamilyID" integer, "FamilyName" text, "ChildID" integer,
+RETURNS TABLE ("SortByProgram" integer, "ProgramGroupID" integer, "FamilyID" integer, "FamilyName" text, "ChildID" integer,
                "ChildName" text, "InvoiceID" integer, "InvoiceDate" timestamp, "TransactionType" text, "TransactionTypeCode" text,
                "Description" text, "ProgramName" text, "ProviderName" text, "StartDate" timestamp, "StopDate" timestamp,
                "Total" numeric, "Void" boolean, "UserName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE '' END, pg."ProgramGroupID", f."FamilyID",
+    SELECT coalesce("criSortByProgram", 0), pg."ProgramGroupID", f."FamilyID",
            f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID", c."LastName" || ', ' || c."FirstName",
            l."InvoiceID", l."InvoiceDate", t."TransactionType", t."TransactionTypeCode", l."Description", pg."ProgramName",
            p."ProviderName", l."StartDate", l."StopDate", l."Total", l."Void", u."FirstName" || ' ' || u."LastName"
@@ -465,25 +465,25 @@ LANGUAGE sql STABLE AS $$
       AND ("criQueueSubmissionStartDate" IS NULL OR l."QueueSubmissionDate" >= "criQueueSubmissionStartDate")
       AND ("criQueueSubmissionStopDate" IS NULL OR l."QueueSubmissionDate" <= "criQueueSubmissionStopDate")
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
-    ORDER BY 1, f."PrimaryLastName", f."PrimaryFirstName", l."InvoiceDate", l."LedgerID"
+    ORDER BY CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE p."ProviderName" END, f."PrimaryLastName", f."PrimaryFirstName", l."InvoiceDate", l."LedgerID"
 $$;
 
 -- The payments among those transactions per program, by payment method (the sub-report's totals).
 CREATE OR REPLACE FUNCTION "srptARLedgerTransaction_TotalByPrograms"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL,
-    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" smallint DEFAULT 0,
-    "criProviderID" integer DEFAULT NULL, "criPortalPayment" smallint DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criPortalPayment" integer DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
     "criQueueSubmissionStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "Cash" numeric, "CheckAmt" numeric, "MoneyOrder" numeric,
                "CreditCard" numeric, "ACH" numeric, "Counter" bigint)
 LANGUAGE sql STABLE AS $$
     SELECT l."ProgramID", min(p."ProgramName"),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CASH', 'CA')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CHK', 'CHECK', 'CK')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('MO', 'MONEYORDER')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CC', 'CREDIT')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") = 'ACH'), count(*)
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CASH', 'CA')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CHK', 'CHECK', 'CK')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('MO', 'MONEYORDER')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CC', 'CREDIT')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") = 'ACH'), 0), count(*)
     FROM "rptaARLedger"(CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) l
     JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = l."PaymentMethodID" LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
     WHERE l."InvoiceDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
@@ -1248,7 +1248,8 @@ LANGUAGE sql STABLE AS $$
     GROUP BY p."ProviderID" ORDER BY p."ProviderName"
 $$;
 
--- The worksheet: one row per child with the vaccines missing and the exemptions, and the totals.
+-- The worksheet: one row per child with the vaccines missing and the exemptions (true, else null: the report counts
+-- the non-null ones), and the totals.
 CREATE OR REPLACE FUNCTION "srptAnnualImmunizationWorksheet"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
     "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
@@ -1258,8 +1259,9 @@ RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "private" b
                "TotalPolio" bigint, "TotalDTP" bigint, "TotalMMR" bigint, "TotalHepB" bigint, "TotalHib" bigint, "TotalVAR" bigint,
                "TotalPBE" bigint, "TotalPME" bigint, "TotalTME" bigint, "TotalCond" bigint, "TotalIEP" bigint, "TotalOverdue" bigint)
 LANGUAGE sql STABLE AS $$
-    SELECT x."ChildID", x."LastName", x."FirstName", NOT p."AgencyOwnedCenter", x.allreq, x.polio < 3, x.dtp < 4, x.mmr < 1, x.hepb < 3,
-           x.hib < 1, x.var < 1, x.pbe, x.pme, x.tme, x.cond, x.iep, x.overdue, count(*) OVER (), count(*) FILTER (WHERE x.allreq) OVER (),
+    SELECT x."ChildID", x."LastName", x."FirstName", NOT p."AgencyOwnedCenter", nullif(x.allreq, false), nullif(x.polio < 3, false),
+           nullif(x.dtp < 4, false), nullif(x.mmr < 1, false), nullif(x.hepb < 3, false), nullif(x.hib < 1, false), nullif(x.var < 1, false),
+           nullif(x.pbe, false), nullif(x.pme, false), nullif(x.tme, false), nullif(x.cond, false), nullif(x.iep, false), nullif(x.overdue, false), count(*) OVER (), count(*) FILTER (WHERE x.allreq) OVER (),
            count(*) FILTER (WHERE x.polio < 3) OVER (), count(*) FILTER (WHERE x.dtp < 4) OVER (), count(*) FILTER (WHERE x.mmr < 1) OVER (),
            count(*) FILTER (WHERE x.hepb < 3) OVER (), count(*) FILTER (WHERE x.hib < 1) OVER (), count(*) FILTER (WHERE x.var < 1) OVER (),
            count(*) FILTER (WHERE x.pbe) OVER (), count(*) FILTER (WHERE x.pme) OVER (), count(*) FILTER (WHERE x.tme) OVER (),

@@ -177,10 +177,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                                 Report.DataMember = "TableName"
                                 ' The cache folder is a Temp folder beside the folder holding the
                                 ' assembly. For example, an assembly in ...\site\bin caches to
-                                ' ...\site\Temp. The path must contain a backslash for the
-                                ' Substring to work.
+                                ' ...\site\Temp (with this system's path separator).
                                 Dim sCurDir As String = System.IO.Path.GetDirectoryName(New Uri(System.Reflection.Assembly.GetExecutingAssembly().CodeBase).LocalPath)
-                                Dim sDir As String = New Uri(sCurDir.Substring(0, sCurDir.LastIndexOf("\")) & "\Temp").LocalPath
+                                Dim sDir As String = New Uri(sCurDir.Substring(0, sCurDir.LastIndexOf(IO.Path.DirectorySeparatorChar)) & IO.Path.DirectorySeparatorChar & "Temp").LocalPath
                                 Report.Document.CacheToDiskLocation = sDir
 
                                 Report.Document.CacheToDisk = True
