@@ -809,7 +809,8 @@ $$;
 
 -- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0) or
 -- program (1), of the user (0: all).
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0, "criSortBy" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0,
+    "criSortBy" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
                "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
                "ProgramCode" text, "ProgramName" text, "UserName" text)
@@ -824,7 +825,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The receipts that cannot post: applied to no invoice of the family, or more than the payment.
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegisterExceptions"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegisterExceptions"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
                "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
                "ProgramCode" text, "ProgramName" text, "UserName" text)
@@ -836,7 +837,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The receipt register as receipts to the families: each receipt with the family's and the agency's addresses.
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegister_MimeNo"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister_MimeNo"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
 RETURNS TABLE ("CashReceiptID" integer, "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyAddress" text,
                "FamilyCity" text, "FamilyState" text, "FamilyZip" text, "TransactionDate" timestamp, "TransactionAmount" numeric,
                "AppliedAmount" numeric, "ReferenceNo" text, "InvoiceInfo" text, "UserName" text, "AgencyName" text, "AgencyAddress" text,
@@ -993,28 +994,28 @@ LANGUAGE sql STABLE AS $$
     FROM n
 $$;
 
--- CD-9400 monthly attendance: one row per child with the month's days (hours attended, E an excused and U an
+-- CD-9400 monthly attendance: one row per child with the month's days (hours attended, @ an excused and A an
 -- unexcused absence), the calendar of the month by week (day numbers and the children attending each day), the days
--- enrolled and attended, the fees due and the receipts of the month.
+-- enrolled and attended, the fees due and the receipts of the month. AgencyOwnedCenter 1 agency-owned centers, 2 the others.
 CREATE OR REPLACE FUNCTION "srptCD9400"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
-    "criDivisionID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0,
-    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criLatchkey" integer DEFAULT 0,
-    "criDataSource" integer DEFAULT 0)
+    "criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criLatchkey" integer DEFAULT 0, "criDataSource" double precision DEFAULT 0)
 RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "GroupDesignation" text, "ProviderClass" text, "DailyFee" numeric,
                "DaysOfEnrollment" bigint, "DaysOfAttendance" bigint, "SubTotalDaysOfAttendance" numeric, "GrandTotalDaysOfAttendance" numeric,
                "TotalFeesDue" numeric, "Remarks" text,
                "AmountReceived1" numeric, "ReceiptNumberAndDate1" text, "AmountReceived2" numeric, "ReceiptNumberAndDate2" text, "AmountReceived3" numeric, "ReceiptNumberAndDate3" text, "AmountReceived4" numeric, "ReceiptNumberAndDate4" text, "AmountReceived5" numeric, "ReceiptNumberAndDate5" text, "AmountReceived6" numeric, "ReceiptNumberAndDate6" text,
                "Day1" text, "Day2" text, "Day3" text, "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text, "Day10" text, "Day11" text, "Day12" text, "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text, "Day19" text, "Day20" text, "Day21" text, "Day22" text, "Day23" text, "Day24" text, "Day25" text, "Day26" text, "Day27" text, "Day28" text, "Day29" text, "Day30" text, "Day31" text, "Sunday1" text, "tSunday1" bigint, "Monday1" text, "tMonday1" bigint, "Tuesday1" text, "tTuesday1" bigint, "Wednesday1" text, "tWednesday1" bigint, "Thursday1" text, "tThursday1" bigint, "Friday1" text, "tFriday1" bigint, "Saturday1" text, "tSaturday1" bigint, "Sunday2" text, "tSunday2" bigint, "Monday2" text, "tMonday2" bigint, "Tuesday2" text, "tTuesday2" bigint, "Wednesday2" text, "tWednesday2" bigint, "Thursday2" text, "tThursday2" bigint, "Friday2" text, "tFriday2" bigint, "Saturday2" text, "tSaturday2" bigint, "Sunday3" text, "tSunday3" bigint, "Monday3" text, "tMonday3" bigint, "Tuesday3" text, "tTuesday3" bigint, "Wednesday3" text, "tWednesday3" bigint, "Thursday3" text, "tThursday3" bigint, "Friday3" text, "tFriday3" bigint, "Saturday3" text, "tSaturday3" bigint, "Sunday4" text, "tSunday4" bigint, "Monday4" text, "tMonday4" bigint, "Tuesday4" text, "tTuesday4" bigint, "Wednesday4" text, "tWednesday4" bigint, "Thursday4" text, "tThursday4" bigint, "Friday4" text, "tFriday4" bigint, "Saturday4" text, "tSaturday4" bigint, "Sunday5" text, "tSunday5" bigint, "Monday5" text, "tMonday5" bigint, "Tuesday5" text, "tTuesday5" bigint, "Wednesday5" text, "tWednesday5" bigint, "Thursday5" text, "tThursday5" bigint, "Friday5" text, "tFriday5" bigint, "Saturday5" text, "tSaturday5" bigint, "Sunday6" text, "tSunday6" bigint, "Monday6" text, "tMonday6" bigint, "Tuesday6" text, "tTuesday6" bigint, "Wednesday6" text, "tWednesday6" bigint, "Thursday6" text, "tThursday6" bigint, "Friday6" text, "tFriday6" bigint, "Saturday6" text, "tSaturday6" bigint)
 LANGUAGE sql STABLE AS $$
-    WITH a AS (SELECT x.*, CASE WHEN x."Attended" THEN rtrim(to_char(x."Hours", 'FM990.99'), '.') WHEN x."Excused" THEN 'E' ELSE 'U' END mark
+    WITH a AS (SELECT x.*, CASE WHEN x."Attended" THEN rtrim(to_char(x."Hours", 'FM990.99'), '.') WHEN x."Excused" THEN '@' ELSE 'A' END mark
                FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID",
                                             "criProgramGroupID", "criProgramID", CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x
                JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
-               WHERE coalesce("criAgencyOwnedCenter", 0) = 0 OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
+               WHERE coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
          r AS (SELECT rc."FamilyID", rc."AppliedAmount", rc."ReferenceNo", rc."TransactionDate",
                       row_number() OVER (PARTITION BY rc."FamilyID" ORDER BY rc."TransactionDate", rc."CashReceiptID") n
                FROM "tblCashReceiptResult" rc WHERE rc."TransactionDate" BETWEEN "criStartDate" AND "criStopDate")
-    SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), min(t."ProviderType"),
+    SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), coalesce(min(t."ProviderType"), ''),
            (SELECT sd."FullTimeRate" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = min(x."ScheduleID") ORDER BY sd."ScheduleDetailID" LIMIT 1),
            count(*), sum(x."Attended"::int), sum(x."Attended"::int)::numeric, (SELECT count(*) FROM a y WHERE y."Attended")::numeric,
            (SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = min(x."FamilyID") AND l."Total" > 0 AND NOT l."Void"
