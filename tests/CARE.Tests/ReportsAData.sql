@@ -1,7 +1,7 @@
 -- Rows of one test world for the report tests (ReportsATests.vb); __T__ is replaced by a unique tag. A provider with a
 -- classroom, a program, a specialist, a family in division 1 with one child scheduled all of 2026, two days of
 -- attendance (8 and 5 hours) and an excused absence in February, provider payments, family invoices and receipts,
--- an attendance sheet with its status and an audit entry.
+-- an attendance sheet with its status, a bank account, a billing category and an audit entry.
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -84,6 +84,10 @@ BEGIN
     VALUES (ts, sch, kid, prov, prog, '2026-02-01', '2026-02-28', '2026-01-25', 1, 880000 + ts);
     INSERT INTO "tlnkTimeSheetTimeSheetStatus" ("TimeSheetTimeSheetStatusID", "TimeSheetID", "TimeSheetStatusID", "StatusDate", "EntryUserID", "ControlNumber")
     VALUES ((SELECT coalesce(max("TimeSheetTimeSheetStatusID"), 0) + 1 FROM "tlnkTimeSheetTimeSheetStatus"), ts, tss, '2026-03-01', 1, 880000 + ts);
+    INSERT INTO "tlkpBankAccount" ("BankAccountID", "BankAccountCode", "Description", "BankAccountNumber", "NextCheckNumber")
+    VALUES ((SELECT coalesce(max("BankAccountID"), 0) + 1 FROM "tlkpBankAccount"), 'BK__T__', 'Bank __T__', '555__T__', 5002);
+    INSERT INTO "tlkpBillingCategory" ("BillingCategoryID", "BillingCategory", "BillingCategoryCode")
+    VALUES ((SELECT coalesce(max("BillingCategoryID"), 0) + 1 FROM "tlkpBillingCategory"), 'Billing __T__', 'BC__T__');
     INSERT INTO "tblAuditLog" ("AuditLogID", "UserID", "AuditLogDate", "AuditLogItemID", "AuditLogActionID", "FamilyID", "FamilyFirstName",
         "FamilyLastName", "ChildID", "ProviderID", "ProviderName", "AuditLogDetail")
     VALUES ((SELECT coalesce(max("AuditLogID"), 0) + 1 FROM "tblAuditLog"), 1, '2026-02-02 10:00', 0, 0, fam, 'Pat', 'Fam__T__', kid, prov,

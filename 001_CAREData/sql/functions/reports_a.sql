@@ -1314,3 +1314,158 @@ LANGUAGE sql STABLE AS $$
            coalesce(sum(l."Total") FILTER (WHERE l."LedgerDate" BETWEEN coalesce("dteProjectionStart", '-infinity') AND coalesce("criReportDate", "dteProjectionStop", 'infinity')), 0)
     FROM l GROUP BY l.g HAVING bool_or(l.inperiod) ORDER BY l.g
 $$;
+
+-- Attendance sheets: the child-schedule-months that the criteria select (schedules of the period's children,
+-- one sheet per calendar month), each with its printed sheet when one was made.
+CREATE OR REPLACE FUNCTION "rptaTimeSheets"(ps timestamp, pe timestamp, div integer, prov integer, apid text, cls integer, ptype integer,
+    fam integer, kid integer, sch integer, prog integer, spec integer, pstart text, pstop text, fstart text, fstop text, cstart text,
+    cstop text, tsstart integer, tsstop integer, pg integer, certdates boolean, childterm boolean, famterm boolean, owned integer)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ProgramID" integer,
+               "MonthStart" date, "MonthStop" date, "TimeSheetID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", c."ChildID", f."FamilyID", p."ProviderID", sd."ProgramID", m::date, (m + interval '1 month' - interval '1 day')::date,
+           (SELECT t."TimeSheetID" FROM "tblTimeSheet" t WHERE t."ScheduleID" = s."ScheduleID" AND t."StartDate"::date = m::date ORDER BY t."TimeSheetID" DESC LIMIT 1)
+    FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL (SELECT d."ProgramID" FROM "tblScheduleDetail" d WHERE d."ScheduleID" = s."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) sd ON true
+    CROSS JOIN generate_series(date_trunc('month', greatest(ps, s."StartDate")), date_trunc('month', least(pe, coalesce(s."StopDate", pe))), interval '1 month') m
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR p."ProviderID" = prov)
+      AND (coalesce(apid, '') = '' OR p."ProviderAPID" = apid) AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls)
+      AND (coalesce(ptype, 0) = 0 OR p."ProviderTypeID" = ptype) AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid) AND (coalesce(sch, 0) = 0 OR s."ScheduleID" = sch)
+      AND (coalesce(prog, 0) = 0 OR sd."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tblProgram" x WHERE x."ProgramID" = sd."ProgramID" AND x."ProgramGroupID" = pg))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+      AND (coalesce(pstart, '') = '' OR upper(p."ProviderName") >= upper(pstart)) AND (coalesce(pstop, 'zzz') = 'zzz' OR upper(p."ProviderName") <= upper(pstop))
+      AND (coalesce(fstart, '') = '' OR upper(f."PrimaryLastName") >= upper(fstart)) AND (coalesce(fstop, 'zzz') = 'zzz' OR upper(f."PrimaryLastName") <= upper(fstop))
+      AND (coalesce(cstart, '') = '' OR upper(c."LastName") >= upper(cstart)) AND (coalesce(cstop, 'zzz') = 'zzz' OR upper(c."LastName") <= upper(cstop))
+      AND (NOT coalesce(certdates, false) OR (f."CertStartDate" <= m + interval '1 month' AND coalesce(f."CertStopDate", 'infinity') >= m))
+      AND (NOT coalesce(childterm, false) OR c."TermDate" IS NULL OR c."TermDate" >= m)
+      AND (NOT coalesce(famterm, false) OR f."TermDate" IS NULL OR f."TermDate" >= m)
+      AND (coalesce(owned, 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = (owned = 1))
+      AND (coalesce(tsstart, 0) = 0 OR EXISTS (SELECT 1 FROM "tblTimeSheet" t WHERE t."ScheduleID" = s."ScheduleID" AND t."TimeSheetID" >= tsstart
+           AND (coalesce(tsstop, 0) = 0 OR t."TimeSheetID" <= tsstop)))
+$$;
+
+-- The default attendance sheet: each day of each sheet's month with whether the schedule covers it, the schedule's
+-- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family, provider and agency.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" text, "MonthName" text,
+               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
+               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
+               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
+               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
+               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
+               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text)
+LANGUAGE sql STABLE AS $$
+    WITH t AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+                   "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
+                   "criProviderStop", "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop",
+                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter")),
+         d AS (SELECT t.*, (SELECT array_agg(dd."DayID") FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
+                            WHERE sd."ScheduleID" = t."ScheduleID") days
+               FROM t)
+    SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
+           'Schedule ' || d."ScheduleID", to_char(d."MonthStart", 'MM/YYYY'), to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
+           NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
+           1 = ANY (coalesce(d.days, '{}')), 2 = ANY (coalesce(d.days, '{}')), 3 = ANY (coalesce(d.days, '{}')), 4 = ANY (coalesce(d.days, '{}')),
+           5 = ANY (coalesce(d.days, '{}')), 6 = ANY (coalesce(d.days, '{}')), 7 = ANY (coalesce(d.days, '{}')),
+           false, false, false, false, false, false, false,
+           c."ChildID", c."FirstName", c."LastName", extract(year FROM age(d."MonthStart", c."BirthDate"))::int, f."FamilyID",
+           CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", pg."ProgramCode", p."ProviderID",
+           p."ProviderName", p."ProviderAPID", pt."ProviderType", p."Phone",
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress2" ELSE p."Address2" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
+           a."AgencyName", a."Address1", a."Phone", a."LogoFile", f."PrimaryFirstName", f."PrimaryLastName", sp."FirstName", sp."LastName",
+           a."City", a."State", a."ZipCode"
+    FROM d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID" JOIN "tblChild" c ON c."ChildID" = d."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = d."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = d."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = d."ProgramID"
+    LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
+    WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
+       OR coalesce("criTimeSheetIDStart", 0) <> 0
+    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
+$$;
+
+-- The number of attendance sheets the criteria select (the screen's count before printing).
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criReportFormatID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProviderSpecialistID" integer DEFAULT 0,
+    "criPaymentTechnicianID" integer DEFAULT 0, OUT "TimeSheetCount" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::int FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+        "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
+        "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop", "criProgramGroupID",
+        "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter") t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
+      AND (coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0)
+$$;
+
+-- The sheets the criteria select, counted per provider.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_CountByProvider"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "TimeSheetCount" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderID", p."ProviderName", count(*)
+    FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+        "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
+        "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop", "criProgramGroupID",
+        "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter") t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0
+    GROUP BY p."ProviderID", p."ProviderName" ORDER BY p."ProviderName"
+$$;
+
+-- The attendance sheet due date for a service month's stop date: the system option TimeSheetDueDay (day of the
+-- following month, default 5).
+CREATE OR REPLACE FUNCTION "spGetTimeSheetDueDate"("criStopDate" timestamp DEFAULT NULL, OUT "DueDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (date_trunc('month', coalesce("criStopDate", now())) + interval '1 month'
+            + (coalesce((SELECT nullif(o."OptionValue", '') FROM "tlkpOption" o WHERE o."OptionName" = 'TimeSheetDueDay'), '5')::int - 1) * interval '1 day')::timestamp
+$$;
+
+-- The attendance sheet format of a program group.
+CREATE OR REPLACE FUNCTION "spGetTimeSheetFormat"("criProgramGroupID" integer DEFAULT 0, OUT "TimeSheetReportFormatID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT g."TimeSheetReportFormatID" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"
+$$;

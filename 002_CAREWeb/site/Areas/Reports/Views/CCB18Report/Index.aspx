@@ -2,4 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>CCB-18 Report</h2>
     <% Html.RenderPartial("ReportCriteria", "DisplayReport DivisionID ProgramGroupID Year Month CountyName Version DateSubmitted isExcelExport*1:CSV|2:Excel") %>
+    <% Html.RenderPartial("ReportCriteria", "DetailListing DivisionID ProgramGroupID Year Month") %>
 </asp:Content>

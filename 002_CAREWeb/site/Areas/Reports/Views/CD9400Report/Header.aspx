@@ -1,0 +1,13 @@
+<%@ Page Title="Report Header" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>CD-9400 Header <%= Html.Encode(ViewData("DivisionName")) %></h2>
+    <p><%= Html.Encode(ViewData("ErrorSummary")) %></p>
+    <form method="post" action="<%= Url.Action("SaveHeader") %>">
+        <input type="hidden" name="DivisionID" value="<%= Html.AttributeEncode(If(ViewData("DivisionID"), If(Model Is Nothing, Nothing, DataBinder.Eval(Model, "DivisionID")))) %>" />
+        <% For Each name In "AgencyName Site".Split(" "c) %>
+        <p><label for="<%= name %>"><%= name %></label>
+            <input type="text" id="<%= name %>" name="<%= name %>" value="<%= Html.AttributeEncode(If(Model Is Nothing, Nothing, DataBinder.Eval(Model, name))) %>" /></p>
+        <% Next %>
+        <input type="submit" value="Save" />
+    </form>
+</asp:Content>
