@@ -1,0 +1,226 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Text
+Imports CAREData
+
+''' <summary>
+''' Report jobs J091–J120 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' rows (ReportsAData.sql, under a unique tag) back from the file that comes back (the PDF stand-in writes each text
+''' as "(text) Tj"); then the calculations that the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsATests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "R" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Prov, Fam, Kid, Sch, Prog, Ctl As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", T))
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+        Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Sch = Sql("SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid)
+        Prog = Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'")
+        Ctl = Sql("SELECT ""ControlNumber"" FROM ""tblTimeSheet"" WHERE ""ChildID"" = " & Kid)
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Posts a report form; the file's text.</summary>
+    Private Function Report(path As String, ParamArray fields As String()) As String
+        Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
+    End Function
+
+    Private Shared Sub AssertPdf(file As String, ParamArray texts As String())
+        Assert.Contains("%PDF", file)
+        For Each s In texts
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J091_J092_1099FormsAndTextExport()
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "01/01/2026", "StopDate", "12/31/2026", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
+        AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T, "1234.5600", "99-" & T)
+        Assert.Contains("Payee " & T & ",AP" & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"isExcelExport", "1"}).ToArray()))
+        Assert.Contains("99-" & T.ToUpper() & ",PAYEE " & T.ToUpper() & ",1 MAIN ST", Report("/Reports/_1099MISCReport/Export", criteria))
+        ' The minimum payment leaves the provider out.
+        Assert.DoesNotContain("Payee " & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"MinimumPayment", "5000"}).ToArray()))
+    End Sub
+
+    <Fact>
+    Public Sub J093_AccrualSummary()
+        AssertPdf(Report("/Reports/AccrualSummaryReport/DisplayReport", "DivisionID", "0", "Year", "2026", "Month", "3", "ProgramID", Prog.ToString()),
+                  "Program " & T, "1234.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J094_ACF700_AndItsDateChecks()
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "Children served")
+        Assert.Contains("You must enter a start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StopDate", "12/31/2026"))
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
+    End Sub
+
+    <Fact>
+    Public Sub J095_J102_J110_J112_AttendanceCounts()
+        Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString(), "DataSource", "1"}
+        AssertPdf(Report("/Reports/ADAComplianceReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "P" & T)
+        AssertPdf(Report("/Reports/AttendanceBreakdownReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T)
+        AssertPdf(Report("/Reports/AttendanceSummaryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "1.75")
+        AssertPdf(Report("/Reports/AverageDailyAttendanceReport/DisplayReport", criteria), "Program " & T, "1.00")
+    End Sub
+
+    <Fact>
+    Public Sub J096_AdmissionAgreementLayouts()
+        For Each layout In {"1", "2", "3"}
+            AssertPdf(Report("/Reports/AdmissionAgreementReport/DisplayReport", "ScheduleID", Sch.ToString(), "ReportFormat", layout), "Kim Kid" & T, "Provider " & T)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J097_J113_J114_SetupListings()
+        AssertPdf(Report("/Reports/AgencyReport/DisplayReport"), "Child Care Agency")
+        AssertPdf(Report("/Reports/BankAccountReport/DisplayReport"), "Bank " & T, "555" & T)
+        AssertPdf(Report("/Reports/BillingCategoryReport/DisplayReport"), "Billing " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J098_AgencyVoucherSummaryExport()
+        Assert.Contains("Provider " & T & ",1,1,1234.5600,1234.5600", Report("/Reports/AgencyVoucherSummaryReport/Export", "DivisionID", "0", "ProviderID", Prov.ToString(),
+            "ReportDate", "06/30/2026", "FiscalStartDate", "07/01/2025", "FiscalStopDate", "06/30/2026", "isExcelExport", "1"))
+    End Sub
+
+    <Fact>
+    Public Sub J099_AnnualImmunization()
+        AssertPdf(Report("/Reports/AnnualImmunizationReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "01/01/2026",
+                         "StopDate", "12/31/2026", "ReportFormat", "1"), "Provider " & T, "Town" & T)
+    End Sub
+
+    <Fact>
+    Public Sub J100_J101_FamilyFeeAgingAndLedger()
+        AssertPdf(Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026"), "Fam" & T & ", Pat")
+        AssertPdf(Report("/Reports/ARTransactionReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "StartDate", "01/01/2026", "StopDate", "12/31/2026",
+                         "ShowTotalPaymentsByProgram", "true"), "Fee January " & T, "Receipt " & T, "40.0000")
+    End Sub
+
+    <Fact>
+    Public Sub J103_J104_AttendanceEnrollmentAndExceptions()
+        Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString()}
+        AssertPdf(Report("/Reports/AttendanceEnrollmentReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Ill " & T, "-3.0000")
+        AssertPdf(Report("/Reports/AttendanceExceptionReport/DisplayReport", criteria.Concat({"ManualEntriesFrom", "1"}).ToArray()), "Kid" & T & ", Kim", "True")
+    End Sub
+
+    <Fact>
+    Public Sub J105_AttendanceHistory()
+        Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "02/28/2026"}
+        AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "5.0000")
+        AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria), "08:00 AM-04:00 PM", "Ill " & T, "13.0000")
+    End Sub
+
+    <Fact>
+    Public Sub J106_AttendanceHoursByMonth()
+        AssertPdf(Report("/Reports/AttendanceHoursByMonthReport/DisplayReport", "StartDate", "01/01/2026", "StopDate", "03/31/2026", "SortGroupBy", "1",
+                         "FamilyID", Fam.ToString()), "Fam" & T & ", Pat", "02/2026", "13.0000", "6.50")
+    End Sub
+
+    <Fact>
+    Public Sub J107_J109_AttendanceSheetBatchesAndStatus()
+        AssertPdf(Report("/Reports/AttendanceSheetBatchReport/DisplayReport", "TimeSheetControlNumber", Ctl.ToString(), "DivisionID", "0"), "Kid" & T & ", Kim", "Received " & T)
+        AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString()), "Kid" & T & ", Kim", "Received " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J108_AttendanceSheetsAndCounts()
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
+        AssertPdf(Report("/Reports/AttendanceSheetReport/DisplayReport", criteria), "Kid" & T & ", Kim", "March 2026", "April 2026")
+        Assert.Contains("""count"":2", Report("/Reports/AttendanceSheetReport/Count", criteria))
+        ' February's sheet was printed already: counted only with the reprints.
+        AssertPdf(Report("/Reports/AttendanceSheetReport/PrintCountByProviderReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/01/2026",
+                         "StopDate", "04/30/2026", "IncludePreviouslyPrintedAttendanceSheets", "true"), "Provider " & T, "3")
+    End Sub
+
+    <Fact>
+    Public Sub J111_AuditLog()
+        AssertPdf(Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026"),
+                  "Changed " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J115_J116_CalWORKsDetailAndExpiration()
+        AssertPdf(Report("/Reports/CalWORKsCaseloadReport/DisplayDetailReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DetailCheck2", "true"), "Kid" & T & ", Kim", "Stage 3")
+        AssertPdf(Report("/Reports/CalWORKsExpirationReport/DisplayReport", "DivisionID", "0", "CalWORKsStageID", "3", "Year", "2026", "Month", "2", "TerminationStatus", "2"),
+                  "Fam" & T & ", Pat")
+    End Sub
+
+    <Fact>
+    Public Sub J117_Caseload()
+        AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "GroupBy", "2", "ShowChildren", "true"),
+                  "Kid" & T & ", Kim", "Fam" & T & ", Pat", "Program " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J118_CashReceiptRegister()
+        AssertPdf(Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1"), "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        Assert.Equal("True", Report("/Reports/CashReceiptRegisterReport/HasData", "DivisionID", "0"))
+    End Sub
+
+    <Fact>
+    Public Sub J119_J120_CCB18DetailAndCD9400()
+        AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
+        AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
+                  "Kid" & T, "8", "@", "A")
+    End Sub
+
+    ''' <summary>A report procedure called the way ReportController.Preview calls it; its rows.</summary>
+    Private Shared Function Rows(procedure As String, ParamArray parameters As SqlParameter()) As DataRowCollection
+        Return New DatabaseUtilities().ExecuteProcedureReturnDataSet(procedure, parameters).Tables(0).Rows
+    End Function
+
+    <Fact>
+    Public Sub AttendanceDaysFallInTheirCDECategories()
+        ' 8 hours full time, 5 hours three-quarter time, an excused absence and 17 more weekdays without attendance.
+        Dim r = Rows("srptAttendanceSummary", New SqlParameter("@criStartDate", #2/1/2026#), New SqlParameter("@criStopDate", #2/28/2026#),
+                     New SqlParameter("@criProviderID", Prov))(0)
+        Assert.Equal({20, 2, 1, 17, 0, 1, 1, 0}, {"EnrolledDays", "Present", "ExcusedAbsences", "UnexcusedAbsences", "FullTimePlus", "FullTime", "ThreeQuarterTime", "HalfTime"}.Select(Function(c) CInt(r(c))).ToArray())
+        Assert.Equal(1.75D, CDec(r("UnadjustedCDEs")))
+        Assert.Equal(8, CInt(r("NonEnrollmentDays")))
+    End Sub
+
+    <Fact>
+    Public Sub AgingPutsTheBalanceInItsAgeBucket()
+        ' Invoice of 1 January: 150 charged, 40 paid.
+        For Each c In {New With {.Asof = #1/20/2026#, .Col = "Current1"}, New With {.Asof = #3/1/2026#, .Col = "Over30"}, New With {.Asof = #6/1/2026#, .Col = "Over90"}}
+            Dim r = Rows("srptARAging", New SqlParameter("@criFamilyID", Fam), New SqlParameter("@criStopDate", c.Asof))(0)
+            Assert.Equal(If(c.Asof < #2/10/2026#, 150D, 110D), CDec(r("AmountOwed")))
+            Assert.Equal(CDec(r("AmountOwed")), CDec(r(c.Col)))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AccrualSplitsCurrentAndPriorServiceMonths()
+        ' Paid 5 March for February's care: prior in March, nothing in February (not yet entered).
+        Dim march = Rows("srptAccrualSummary", New SqlParameter("@criStartDate", #3/1/2026#), New SqlParameter("@criStopDate", #3/31/2026#), New SqlParameter("@criProgramID", Prog))(0)
+        Assert.Equal({0D, 1234.56D, 1234.56D}, {CDec(march("CurrentAmount")), CDec(march("PriorAmount")), CDec(march("YTDAmount"))})
+        Assert.Empty(Rows("srptAccrualSummary", New SqlParameter("@criStartDate", #2/1/2026#), New SqlParameter("@criStopDate", #2/28/2026#), New SqlParameter("@criProgramID", Prog)))
+    End Sub
+
+    <Fact>
+    Public Sub AttendanceSheetsAreOnePerScheduleMonth()
+        Dim count = New DatabaseUtilities().ExecuteProcedureReturnField("srptTimeSheet_Count", New SqlParameter("@criProviderID", Prov),
+            New SqlParameter("@criStartDate", #1/1/2026#), New SqlParameter("@criStopDate", #12/31/2026#))
+        ' Twelve months of 2026, less February's sheet already printed.
+        Assert.Equal(11, CInt(count))
+    End Sub
+End Class
