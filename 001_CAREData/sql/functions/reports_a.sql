@@ -239,8 +239,8 @@ $$;
 CREATE OR REPLACE FUNCTION "srpt1099MISC"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criProviderNameStart" text DEFAULT NULL, "criProviderNameStop" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT 0,
     "criExcludeGarnishments" boolean DEFAULT false, "criClassificationID" integer DEFAULT 0, "criMinPaymentAmount" numeric DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" smallint DEFAULT 1,
-    "criDataSource" smallint DEFAULT 1, "criUseMainAddress" smallint DEFAULT 1)
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criDataSource" integer DEFAULT 1, "criUseMainAddress" integer DEFAULT 1)
 RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderAPID" text, "TaxID" text,
                "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
                "ProviderTotal" numeric, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text,
@@ -277,8 +277,8 @@ $$;
 CREATE OR REPLACE FUNCTION "sp1099MiscExport"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criProviderNameStart" text DEFAULT NULL, "criProviderNameStop" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT 0,
     "criExcludeGarnishments" boolean DEFAULT false, "criClassificationID" integer DEFAULT 0, "criMinPaymentAmount" numeric DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" smallint DEFAULT 1,
-    "criDataSource" smallint DEFAULT 1, "criUseMainAddress" smallint DEFAULT 1)
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criDataSource" integer DEFAULT 1, "criUseMainAddress" integer DEFAULT 1)
 RETURNS TABLE ("PayerFederalID" text, "PayeeTaxID" text, "PayeeName" text, "Address" text, "City" text, "State" text,
                "ZipCode" text, "Amount" numeric)
 LANGUAGE sql STABLE AS $$
@@ -392,10 +392,10 @@ $$;
 -- A/R aging as of the stop date: each invoice's balance (its charges less its payments) in the bucket of its age.
 CREATE OR REPLACE FUNCTION "srptARAging"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
     "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criARAgingCategory" smallint DEFAULT 0, "criFamilyTermShow" smallint DEFAULT 0,
-    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" smallint DEFAULT 0,
-    "criTANF" smallint DEFAULT 2, "criVoid" smallint DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criLanguage" smallint DEFAULT 2)
+    "criStopDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criARAgingCategory" integer DEFAULT 0, "criFamilyTermShow" integer DEFAULT 0,
+    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" integer DEFAULT 0,
+    "criTANF" integer DEFAULT 2, "criVoid" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criLanguage" integer DEFAULT 2)
 RETURNS TABLE ("GroupBy" text, "GroupByProvider" text, "SpecialistName" text, "ProviderName" text, "ProgramName" text,
                "FamilyID" integer, "FamilyName" text, "PrimaryLastName" text, "PrimaryFirstName" text, "CertStartDate" timestamp,
                "CertStopDate" timestamp, "TermDate" timestamp, "InvoiceID" integer, "InvoiceDate" timestamp, "AmountOwed" numeric,
@@ -435,16 +435,16 @@ $$;
 -- A/R ledger transactions in the period.
 CREATE OR REPLACE FUNCTION "srptARLedgerTransaction"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL,
-    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" smallint DEFAULT 0,
-    "criProviderID" integer DEFAULT NULL, "criPortalPayment" smallint DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criPortalPayment" integer DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
     "criQueueSubmissionStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("SortByProgram" text, "ProgramGroupID" integer, "FamilyID" integer, "FamilyName" text, "ChildID" integer,
+RETURNS TABLE ("SortByProgram" integer, "ProgramGroupID" integer, "FamilyID" integer, "FamilyName" text, "ChildID" integer,
                "ChildName" text, "InvoiceID" integer, "InvoiceDate" timestamp, "TransactionType" text, "TransactionTypeCode" text,
                "Description" text, "ProgramName" text, "ProviderName" text, "StartDate" timestamp, "StopDate" timestamp,
                "Total" numeric, "Void" boolean, "UserName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE '' END, pg."ProgramGroupID", f."FamilyID",
+    SELECT coalesce("criSortByProgram", 0), pg."ProgramGroupID", f."FamilyID",
            f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID", c."LastName" || ', ' || c."FirstName",
            l."InvoiceID", l."InvoiceDate", t."TransactionType", t."TransactionTypeCode", l."Description", pg."ProgramName",
            p."ProviderName", l."StartDate", l."StopDate", l."Total", l."Void", u."FirstName" || ' ' || u."LastName"
@@ -465,25 +465,25 @@ LANGUAGE sql STABLE AS $$
       AND ("criQueueSubmissionStartDate" IS NULL OR l."QueueSubmissionDate" >= "criQueueSubmissionStartDate")
       AND ("criQueueSubmissionStopDate" IS NULL OR l."QueueSubmissionDate" <= "criQueueSubmissionStopDate")
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
-    ORDER BY 1, f."PrimaryLastName", f."PrimaryFirstName", l."InvoiceDate", l."LedgerID"
+    ORDER BY CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE p."ProviderName" END, f."PrimaryLastName", f."PrimaryFirstName", l."InvoiceDate", l."LedgerID"
 $$;
 
 -- The payments among those transactions per program, by payment method (the sub-report's totals).
 CREATE OR REPLACE FUNCTION "srptARLedgerTransaction_TotalByPrograms"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL,
-    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" smallint DEFAULT 0,
-    "criDataSource" smallint DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" smallint DEFAULT 0,
-    "criProviderID" integer DEFAULT NULL, "criPortalPayment" smallint DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criSortByProgram" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criPortalPayment" integer DEFAULT 0, "criQueueSubmissionStartDate" timestamp DEFAULT NULL,
     "criQueueSubmissionStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "Cash" numeric, "CheckAmt" numeric, "MoneyOrder" numeric,
                "CreditCard" numeric, "ACH" numeric, "Counter" bigint)
 LANGUAGE sql STABLE AS $$
     SELECT l."ProgramID", min(p."ProgramName"),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CASH', 'CA')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CHK', 'CHECK', 'CK')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('MO', 'MONEYORDER')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CC', 'CREDIT')),
-           -sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") = 'ACH'), count(*)
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CASH', 'CA')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CHK', 'CHECK', 'CK')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('MO', 'MONEYORDER')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") IN ('CC', 'CREDIT')), 0),
+           coalesce(-sum(l."Total") FILTER (WHERE upper(m."PaymentMethodCode") = 'ACH'), 0), count(*)
     FROM "rptaARLedger"(CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) l
     JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = l."PaymentMethodID" LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
     WHERE l."InvoiceDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
@@ -809,7 +809,8 @@ $$;
 
 -- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0) or
 -- program (1), of the user (0: all).
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0, "criSortBy" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0,
+    "criSortBy" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
                "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
                "ProgramCode" text, "ProgramName" text, "UserName" text)
@@ -824,7 +825,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The receipts that cannot post: applied to no invoice of the family, or more than the payment.
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegisterExceptions"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegisterExceptions"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
                "PaymentMethod" text, "InvoiceID" integer, "Description" text, "AppliedAmount" numeric, "ReferenceNo" text,
                "ProgramCode" text, "ProgramName" text, "UserName" text)
@@ -836,7 +837,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The receipt register as receipts to the families: each receipt with the family's and the agency's addresses.
-CREATE OR REPLACE FUNCTION "srptCashReceiptRegister_MimeNo"("criDivisionID" integer DEFAULT 0, "criUserID" integer DEFAULT 0)
+CREATE OR REPLACE FUNCTION "srptCashReceiptRegister_MimeNo"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
 RETURNS TABLE ("CashReceiptID" integer, "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyAddress" text,
                "FamilyCity" text, "FamilyState" text, "FamilyZip" text, "TransactionDate" timestamp, "TransactionAmount" numeric,
                "AppliedAmount" numeric, "ReferenceNo" text, "InvoiceInfo" text, "UserName" text, "AgencyName" text, "AgencyAddress" text,
@@ -993,28 +994,28 @@ LANGUAGE sql STABLE AS $$
     FROM n
 $$;
 
--- CD-9400 monthly attendance: one row per child with the month's days (hours attended, E an excused and U an
+-- CD-9400 monthly attendance: one row per child with the month's days (hours attended, @ an excused and A an
 -- unexcused absence), the calendar of the month by week (day numbers and the children attending each day), the days
--- enrolled and attended, the fees due and the receipts of the month.
+-- enrolled and attended, the fees due and the receipts of the month. AgencyOwnedCenter 1 agency-owned centers, 2 the others.
 CREATE OR REPLACE FUNCTION "srptCD9400"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
-    "criDivisionID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0,
-    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criLatchkey" integer DEFAULT 0,
-    "criDataSource" integer DEFAULT 0)
+    "criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criLatchkey" integer DEFAULT 0, "criDataSource" double precision DEFAULT 0)
 RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "GroupDesignation" text, "ProviderClass" text, "DailyFee" numeric,
                "DaysOfEnrollment" bigint, "DaysOfAttendance" bigint, "SubTotalDaysOfAttendance" numeric, "GrandTotalDaysOfAttendance" numeric,
                "TotalFeesDue" numeric, "Remarks" text,
                "AmountReceived1" numeric, "ReceiptNumberAndDate1" text, "AmountReceived2" numeric, "ReceiptNumberAndDate2" text, "AmountReceived3" numeric, "ReceiptNumberAndDate3" text, "AmountReceived4" numeric, "ReceiptNumberAndDate4" text, "AmountReceived5" numeric, "ReceiptNumberAndDate5" text, "AmountReceived6" numeric, "ReceiptNumberAndDate6" text,
                "Day1" text, "Day2" text, "Day3" text, "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text, "Day10" text, "Day11" text, "Day12" text, "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text, "Day19" text, "Day20" text, "Day21" text, "Day22" text, "Day23" text, "Day24" text, "Day25" text, "Day26" text, "Day27" text, "Day28" text, "Day29" text, "Day30" text, "Day31" text, "Sunday1" text, "tSunday1" bigint, "Monday1" text, "tMonday1" bigint, "Tuesday1" text, "tTuesday1" bigint, "Wednesday1" text, "tWednesday1" bigint, "Thursday1" text, "tThursday1" bigint, "Friday1" text, "tFriday1" bigint, "Saturday1" text, "tSaturday1" bigint, "Sunday2" text, "tSunday2" bigint, "Monday2" text, "tMonday2" bigint, "Tuesday2" text, "tTuesday2" bigint, "Wednesday2" text, "tWednesday2" bigint, "Thursday2" text, "tThursday2" bigint, "Friday2" text, "tFriday2" bigint, "Saturday2" text, "tSaturday2" bigint, "Sunday3" text, "tSunday3" bigint, "Monday3" text, "tMonday3" bigint, "Tuesday3" text, "tTuesday3" bigint, "Wednesday3" text, "tWednesday3" bigint, "Thursday3" text, "tThursday3" bigint, "Friday3" text, "tFriday3" bigint, "Saturday3" text, "tSaturday3" bigint, "Sunday4" text, "tSunday4" bigint, "Monday4" text, "tMonday4" bigint, "Tuesday4" text, "tTuesday4" bigint, "Wednesday4" text, "tWednesday4" bigint, "Thursday4" text, "tThursday4" bigint, "Friday4" text, "tFriday4" bigint, "Saturday4" text, "tSaturday4" bigint, "Sunday5" text, "tSunday5" bigint, "Monday5" text, "tMonday5" bigint, "Tuesday5" text, "tTuesday5" bigint, "Wednesday5" text, "tWednesday5" bigint, "Thursday5" text, "tThursday5" bigint, "Friday5" text, "tFriday5" bigint, "Saturday5" text, "tSaturday5" bigint, "Sunday6" text, "tSunday6" bigint, "Monday6" text, "tMonday6" bigint, "Tuesday6" text, "tTuesday6" bigint, "Wednesday6" text, "tWednesday6" bigint, "Thursday6" text, "tThursday6" bigint, "Friday6" text, "tFriday6" bigint, "Saturday6" text, "tSaturday6" bigint)
 LANGUAGE sql STABLE AS $$
-    WITH a AS (SELECT x.*, CASE WHEN x."Attended" THEN rtrim(to_char(x."Hours", 'FM990.99'), '.') WHEN x."Excused" THEN 'E' ELSE 'U' END mark
+    WITH a AS (SELECT x.*, CASE WHEN x."Attended" THEN rtrim(to_char(x."Hours", 'FM990.99'), '.') WHEN x."Excused" THEN '@' ELSE 'A' END mark
                FROM "rptaAttendanceDaysCDE"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID",
                                             "criProgramGroupID", "criProgramID", CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x
                JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
-               WHERE coalesce("criAgencyOwnedCenter", 0) = 0 OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
+               WHERE coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
          r AS (SELECT rc."FamilyID", rc."AppliedAmount", rc."ReferenceNo", rc."TransactionDate",
                       row_number() OVER (PARTITION BY rc."FamilyID" ORDER BY rc."TransactionDate", rc."CashReceiptID") n
                FROM "tblCashReceiptResult" rc WHERE rc."TransactionDate" BETWEEN "criStartDate" AND "criStopDate")
-    SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), min(t."ProviderType"),
+    SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), coalesce(min(t."ProviderType"), ''),
            (SELECT sd."FullTimeRate" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = min(x."ScheduleID") ORDER BY sd."ScheduleDetailID" LIMIT 1),
            count(*), sum(x."Attended"::int), sum(x."Attended"::int)::numeric, (SELECT count(*) FROM a y WHERE y."Attended")::numeric,
            (SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = min(x."FamilyID") AND l."Total" > 0 AND NOT l."Void"
@@ -1138,4 +1139,333 @@ LANGUAGE sql STABLE AS $$
     FROM a x JOIN "tblChild" c ON c."ChildID" = x."ChildID" JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
     LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
     GROUP BY x."ChildID" ORDER BY 3, 2
+$$;
+
+-- CCB-18 items: the children and families of the division and program group with a schedule in the month (items 1
+-- and 2), the children who started (3) and those who left (4) in the month, one row per child or family.
+CREATE OR REPLACE FUNCTION "srptCCB18_Detail"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criItem1" boolean DEFAULT false,
+    "criItem2" boolean DEFAULT false, "criItem3" boolean DEFAULT false, "criItem4" boolean DEFAULT false)
+RETURNS TABLE ("Item_SubCategory" integer, "Item_SubCategoryDescription" text, "Item_SubSubCategory" integer,
+               "Item_SubSubCategoryDescription" text, "LineDescription" text, "ItemDescription" text, "ID" integer, "FirstName" text,
+               "LastName" text, "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT DISTINCT c."ChildID", c."FirstName", c."LastName", c."FirstEnrolled", c."TermDate", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp JOIN "tblProgram" p USING ("ProgramID")
+               WHERE cp."ChildID" = c."ChildID" AND p."ProgramGroupID" = "criProgramGroupID"))),
+    i AS (SELECT 1 item, 'Children served'::text d, c."ChildID" id, c."FirstName" fn, c."LastName" ln FROM c
+          UNION SELECT 2, 'Families served', c."FamilyID", c."PrimaryFirstName", c."PrimaryLastName" FROM c
+          UNION SELECT 3, 'Children who started', c."ChildID", c."FirstName", c."LastName" FROM c WHERE c."FirstEnrolled" BETWEEN "criStartDate" AND "criStopDate"
+          UNION SELECT 4, 'Children who left', c."ChildID", c."FirstName", c."LastName" FROM c WHERE c."TermDate" BETWEEN "criStartDate" AND "criStopDate")
+    SELECT i.item, i.d, i.item, i.d, 'Line ' || i.item, i.d, i.id, i.fn, i.ln, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
+           coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
+           coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All')
+    FROM i
+    WHERE NOT (coalesce("criItem1", false) OR coalesce("criItem2", false) OR coalesce("criItem3", false) OR coalesce("criItem4", false))
+       OR (i.item = 1 AND "criItem1") OR (i.item = 2 AND "criItem2") OR (i.item = 3 AND "criItem3") OR (i.item = 4 AND "criItem4")
+    ORDER BY i.item, i.ln, i.fn
+$$;
+
+-- The CCB-18 report: each item's count, with the division's header comments and contact.
+CREATE OR REPLACE FUNCTION "srptCCB18"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("MemberID" integer, "LineDescription" text, "Item_SubCategoryDescription" text, "Item_SubSubCategoryDescription" text,
+               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n.item, 'Line ' || n.item, n.d, coalesce(count(x."ID"), 0)::text, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
+           coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
+           coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All'),
+           h."ContactPerson", h."Comments"
+    FROM (VALUES (1, 'Children served'), (2, 'Families served'), (3, 'Children who started'), (4, 'Children who left')) n(item, d)
+    LEFT JOIN "srptCCB18_Detail"("criStartDate", "criStopDate", "criDivisionID", "criProgramGroupID") x ON x."Item_SubCategory" = n.item
+    LEFT JOIN "tblCCB18_Header" h ON h."DivisionID" = "criDivisionID"
+    GROUP BY n.item, n.d, h."ContactPerson", h."Comments" ORDER BY n.item
+$$;
+
+-- Immunizations of the children enrolled in the period: doses per vaccine (codes POLIO, DTP, MMR, HEPB, HIB, VAR),
+-- exemptions (ExemptReason 1 personal belief, 2 permanent medical, 3 temporary medical, 4 conditional, 5 IEP) and
+-- whether each child has all required doses (3 polio, 4 DTP, 1 MMR, 3 hepatitis B, 1 Hib, 1 varicella).
+CREATE OR REPLACE FUNCTION "rptaImmunizations"(div integer, spec integer, prog integer, prov integer, cls integer, ps timestamp, pe timestamp)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "ProviderID" integer, polio bigint, dtp bigint, mmr bigint, hepb bigint,
+               hib bigint, var bigint, pbe boolean, pme boolean, tme boolean, cond boolean, iep boolean, allreq boolean, overdue boolean)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT DISTINCT ON (c."ChildID") c."ChildID", c."FirstName", c."LastName", c."BirthDate", s."ProviderID"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        WHERE s."StartDate" <= coalesce(pe, 'infinity') AND coalesce(s."StopDate", 'infinity') >= coalesce(ps, '-infinity')
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls)
+          AND (coalesce(prog, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp WHERE cp."ChildID" = c."ChildID" AND cp."ProgramID" = prog))
+          AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+        ORDER BY c."ChildID", s."StartDate" DESC),
+    d AS (SELECT c.*, (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") LIKE 'POLIO%') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) polio,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('DTP', 'DTAP', 'DTD')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) dtp,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") = 'MMR') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) mmr,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('HEPB', 'HEB')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) hepb,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") = 'HIB') FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) hib,
+                 (SELECT count(*) FILTER (WHERE upper(i."ImmunizationCode") IN ('VAR', 'VARICELLA')) FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i USING ("ImmunizationID") WHERE ci."ChildID" = c."ChildID" AND ci."ImmunizationDate" IS NOT NULL) var,
+                 (SELECT array_agg(ci."ExemptReason") FROM "tlnkChildImmunization" ci WHERE ci."ChildID" = c."ChildID" AND ci."ExemptReason" > 0
+                    AND (ci."ExemptStopDate" IS NULL OR ci."ExemptStopDate" >= coalesce(ps, now()))) ex
+          FROM c)
+    SELECT d."ChildID", d."FirstName", d."LastName", d."ProviderID", d.polio, d.dtp, d.mmr, d.hepb, d.hib, d.var,
+           1 = ANY (coalesce(d.ex, '{}')), 2 = ANY (coalesce(d.ex, '{}')), 3 = ANY (coalesce(d.ex, '{}')), 4 = ANY (coalesce(d.ex, '{}')),
+           5 = ANY (coalesce(d.ex, '{}')), d.polio >= 3 AND d.dtp >= 4 AND d.mmr >= 1 AND d.hepb >= 3 AND d.hib >= 1 AND d.var >= 1,
+           NOT (d.polio >= 3 AND d.dtp >= 4 AND d.mmr >= 1 AND d.hepb >= 3 AND d.hib >= 1 AND d.var >= 1) AND d.ex IS NULL
+    FROM d
+$$;
+
+-- The annual immunization report: per provider the children, those fully immunized, exempt, overdue and missing
+-- each vaccine, and the children by number of doses of each.
+CREATE OR REPLACE FUNCTION "srptAnnualImmunization"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("AgencyProviderName" text, "AgencyProviderAddress" text, "AgencyProviderCity" text, "AgencyProviderCounty" text,
+               "AgencyProviderZipCode" text, "AgencyProviderPhone" text, "LicenceNo" text, "private" boolean, "TotalChildren" bigint,
+               "TotalChildrenWithAllVac" bigint, "TotalPBE" bigint, "TotalPME" bigint, "TotalTME" bigint, "TotalCond" bigint, "TotalIEP" bigint,
+               "TotalOverdue" bigint, "TotalChildrenMissingVac" bigint, "ChildrenMissingPolio" bigint, "ChildrenMissingDTP" bigint,
+               "ChildrenMissingMMR" bigint, "ChildrenMissingHep" bigint, "ChildrenMissingHib" bigint, "ChildrenMissingVar" bigint,
+               "ExemptPersonal" bigint, "ExemptPersonalHealthCare" bigint, "ExemptPersonalReligious" bigint, "FollowUpA" bigint, "NoFollowUpB" bigint,
+               "Polio0" bigint, "Polio1" bigint, "Polio2" bigint, "Polio3" bigint, "DTD0" bigint, "DTD1" bigint, "DTD2" bigint, "DTD3" bigint,
+               "DTD4" bigint, "MMR0" bigint, "MMR1" bigint, "HEB0" bigint, "HEB1" bigint, "HEB2" bigint, "HEB3" bigint, "HiB0" bigint,
+               "HiB1" bigint, "Varicella0" bigint, "Varicella1" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."Address1", p."City", NULL::text, p."ZipCode", p."Phone", p."LicenseNoPreSchool", NOT p."AgencyOwnedCenter",
+           count(*), count(*) FILTER (WHERE x.allreq), count(*) FILTER (WHERE x.pbe), count(*) FILTER (WHERE x.pme), count(*) FILTER (WHERE x.tme),
+           count(*) FILTER (WHERE x.cond), count(*) FILTER (WHERE x.iep), count(*) FILTER (WHERE x.overdue), count(*) FILTER (WHERE NOT x.allreq),
+           count(*) FILTER (WHERE x.polio < 3), count(*) FILTER (WHERE x.dtp < 4), count(*) FILTER (WHERE x.mmr < 1), count(*) FILTER (WHERE x.hepb < 3),
+           count(*) FILTER (WHERE x.hib < 1), count(*) FILTER (WHERE x.var < 1), count(*) FILTER (WHERE x.pbe), count(*) FILTER (WHERE x.pme),
+           count(*) FILTER (WHERE x.pbe AND x.pme), count(*) FILTER (WHERE x.cond OR x.tme), count(*) FILTER (WHERE x.overdue),
+           count(*) FILTER (WHERE x.polio = 0), count(*) FILTER (WHERE x.polio = 1), count(*) FILTER (WHERE x.polio = 2), count(*) FILTER (WHERE x.polio >= 3),
+           count(*) FILTER (WHERE x.dtp = 0), count(*) FILTER (WHERE x.dtp = 1), count(*) FILTER (WHERE x.dtp = 2), count(*) FILTER (WHERE x.dtp = 3),
+           count(*) FILTER (WHERE x.dtp >= 4), count(*) FILTER (WHERE x.mmr = 0), count(*) FILTER (WHERE x.mmr >= 1),
+           count(*) FILTER (WHERE x.hepb = 0), count(*) FILTER (WHERE x.hepb = 1), count(*) FILTER (WHERE x.hepb = 2), count(*) FILTER (WHERE x.hepb >= 3),
+           count(*) FILTER (WHERE x.hib = 0), count(*) FILTER (WHERE x.hib >= 1), count(*) FILTER (WHERE x.var = 0), count(*) FILTER (WHERE x.var >= 1)
+    FROM "rptaImmunizations"("criDivisionID", "criSpecialistID", "criProgramID", "criProviderID", "criClassroomID", "criStartDate", "criStopDate") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    GROUP BY p."ProviderID" ORDER BY p."ProviderName"
+$$;
+
+-- The worksheet: one row per child with the vaccines missing and the exemptions (true, else null: the report counts
+-- the non-null ones), and the totals.
+CREATE OR REPLACE FUNCTION "srptAnnualImmunizationWorksheet"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "private" boolean, "AllReqVac" boolean, "NOTALLPolio" boolean,
+               "NOTAllDTD" boolean, "NOTAllMMR" boolean, "NOTAllHep" boolean, "NOTAllHib" boolean, "NOTAllVAR" boolean, "PBE" boolean,
+               "PME" boolean, "TME" boolean, "Cond" boolean, "IEP" boolean, "OverDue" boolean, "TotalChildren" bigint, "TotalReqVac" bigint,
+               "TotalPolio" bigint, "TotalDTP" bigint, "TotalMMR" bigint, "TotalHepB" bigint, "TotalHib" bigint, "TotalVAR" bigint,
+               "TotalPBE" bigint, "TotalPME" bigint, "TotalTME" bigint, "TotalCond" bigint, "TotalIEP" bigint, "TotalOverdue" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildID", x."LastName", x."FirstName", NOT p."AgencyOwnedCenter", nullif(x.allreq, false), nullif(x.polio < 3, false),
+           nullif(x.dtp < 4, false), nullif(x.mmr < 1, false), nullif(x.hepb < 3, false), nullif(x.hib < 1, false), nullif(x.var < 1, false),
+           nullif(x.pbe, false), nullif(x.pme, false), nullif(x.tme, false), nullif(x.cond, false), nullif(x.iep, false), nullif(x.overdue, false), count(*) OVER (), count(*) FILTER (WHERE x.allreq) OVER (),
+           count(*) FILTER (WHERE x.polio < 3) OVER (), count(*) FILTER (WHERE x.dtp < 4) OVER (), count(*) FILTER (WHERE x.mmr < 1) OVER (),
+           count(*) FILTER (WHERE x.hepb < 3) OVER (), count(*) FILTER (WHERE x.hib < 1) OVER (), count(*) FILTER (WHERE x.var < 1) OVER (),
+           count(*) FILTER (WHERE x.pbe) OVER (), count(*) FILTER (WHERE x.pme) OVER (), count(*) FILTER (WHERE x.tme) OVER (),
+           count(*) FILTER (WHERE x.cond) OVER (), count(*) FILTER (WHERE x.iep) OVER (), count(*) FILTER (WHERE x.overdue) OVER ()
+    FROM "rptaImmunizations"("criDivisionID", "criSpecialistID", "criProgramID", "criProviderID", "criClassroomID", "criStartDate", "criStopDate") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY x."LastName", x."FirstName"
+$$;
+
+-- Agency voucher summary: the payments (vouchers) that the criteria select, summed per provider (Grouping 1),
+-- program (2) or family (3): vouchers, children, the amount in the voucher period and in the fiscal year to the
+-- report date.
+CREATE OR REPLACE FUNCTION "srptAgencyVoucherSummary"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL,
+    "criProviderID" integer DEFAULT 0, "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0,
+    "criBatchIDStart" integer DEFAULT 0, "criBatchIDStop" integer DEFAULT 0, "criVoucherIDStart" integer DEFAULT 0, "criVoucherIDStop" integer DEFAULT 0,
+    "criCheckStart" integer DEFAULT 0, "criCheckStop" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT 0,
+    "criPaymentTypeID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criMethodOfPayment" integer DEFAULT 0, "criGrouping" integer DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("RowID" bigint, "GroupName" text, "Vouchers" bigint, "Children" bigint, "Amount" numeric, "FiscalYearToDate" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT x.*, CASE "criGrouping" WHEN 2 THEN pg."ProgramName" WHEN 3 THEN f."PrimaryLastName" || ' ' || f."PrimaryFirstName" ELSE p."ProviderName" END g,
+               x."LedgerDate" BETWEEN coalesce("criVoucherDateStart", '-infinity') AND coalesce("criVoucherDateStop", 'infinity')
+               AND x."StartDate" <= coalesce("criServDateStop", 'infinity') AND x."StopDate" >= coalesce("criServDateStart", '-infinity') inperiod
+        FROM "rptaPayments"("criDataSource") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = x."ProgramID" LEFT JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        WHERE NOT x."Void" AND (coalesce("criDivisionID", 0) = 0 OR x."DivisionID" = "criDivisionID")
+          AND (coalesce("criProviderID", 0) = 0 OR x."ProviderID" = "criProviderID") AND ("criProviderAPID" IS NULL OR p."ProviderAPID" = "criProviderAPID")
+          AND (coalesce("criProgramID", 0) = 0 OR x."ProgramID" = "criProgramID") AND (coalesce("criProgramGroupID", 0) = 0 OR pg."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criFamilyID", 0) = 0 OR x."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR x."ChildID" = "criChildID")
+          AND (coalesce("criBatchIDStart", 0) = 0 OR x."BatchID" >= "criBatchIDStart") AND (coalesce("criBatchIDStop", 0) = 0 OR x."BatchID" <= "criBatchIDStop")
+          AND (coalesce("criVoucherIDStart", 0) = 0 OR x."VoucherID" >= "criVoucherIDStart") AND (coalesce("criVoucherIDStop", 0) = 0 OR x."VoucherID" <= "criVoucherIDStop")
+          AND (coalesce("criCheckStart", 0) = 0 OR x."WarrantNumber" ~ '^\d+$' AND x."WarrantNumber"::bigint >= "criCheckStart")
+          AND (coalesce("criCheckStop", 0) = 0 OR x."WarrantNumber" ~ '^\d+$' AND x."WarrantNumber"::bigint <= "criCheckStop")
+          AND (coalesce("criUserID", 0) = 0 OR x."UserID" = "criUserID") AND (coalesce("criPaymentTypeID", 0) = 0 OR x."PaymentTypeID" = "criPaymentTypeID")
+          AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+          AND (coalesce("criMethodOfPayment", 0) = 0 OR p."DirectDeposit" = ("criMethodOfPayment" = 2))
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND ("criPayeeStart" IS NULL OR upper(coalesce(p."PayeeName", p."ProviderName")) >= upper("criPayeeStart"))
+          AND ("criPayeeStop" IS NULL OR upper(coalesce(p."PayeeName", p."ProviderName")) <= upper("criPayeeStop") || 'ZZZZZZ')
+          AND ("criControlNumberStart" IS NULL OR x."ControlNumber" >= "criControlNumberStart") AND ("criControlNumberStop" IS NULL OR x."ControlNumber" <= "criControlNumberStop")
+          AND (NOT coalesce("criExcludeGarnishments", false) OR x."ProviderGarnishmentID" IS NULL))
+    SELECT row_number() OVER (ORDER BY l.g), l.g, count(DISTINCT l."VoucherID") FILTER (WHERE l.inperiod), count(DISTINCT l."ChildID") FILTER (WHERE l.inperiod),
+           coalesce(sum(l."Total") FILTER (WHERE l.inperiod), 0),
+           coalesce(sum(l."Total") FILTER (WHERE l."LedgerDate" BETWEEN coalesce("dteProjectionStart", '-infinity') AND coalesce("criReportDate", "dteProjectionStop", 'infinity')), 0)
+    FROM l GROUP BY l.g HAVING bool_or(l.inperiod) ORDER BY l.g
+$$;
+
+-- Attendance sheets: the child-schedule-months that the criteria select (schedules of the period's children,
+-- one sheet per calendar month), each with its printed sheet when one was made.
+CREATE OR REPLACE FUNCTION "rptaTimeSheets"(ps timestamp, pe timestamp, div integer, prov integer, apid text, cls integer, ptype integer,
+    fam integer, kid integer, sch integer, prog integer, spec integer, pstart text, pstop text, fstart text, fstop text, cstart text,
+    cstop text, tsstart integer, tsstop integer, pg integer, certdates boolean, childterm boolean, famterm boolean, owned integer)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ProgramID" integer,
+               "MonthStart" date, "MonthStop" date, "TimeSheetID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", c."ChildID", f."FamilyID", p."ProviderID", sd."ProgramID", m::date, (m + interval '1 month' - interval '1 day')::date,
+           (SELECT t."TimeSheetID" FROM "tblTimeSheet" t WHERE t."ScheduleID" = s."ScheduleID" AND t."StartDate"::date = m::date ORDER BY t."TimeSheetID" DESC LIMIT 1)
+    FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL (SELECT d."ProgramID" FROM "tblScheduleDetail" d WHERE d."ScheduleID" = s."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) sd ON true
+    CROSS JOIN generate_series(date_trunc('month', greatest(ps, s."StartDate")), date_trunc('month', least(pe, coalesce(s."StopDate", pe))), interval '1 month') m
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR p."ProviderID" = prov)
+      AND (coalesce(apid, '') = '' OR p."ProviderAPID" = apid) AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls)
+      AND (coalesce(ptype, 0) = 0 OR p."ProviderTypeID" = ptype) AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid) AND (coalesce(sch, 0) = 0 OR s."ScheduleID" = sch)
+      AND (coalesce(prog, 0) = 0 OR sd."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tblProgram" x WHERE x."ProgramID" = sd."ProgramID" AND x."ProgramGroupID" = pg))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+      AND (coalesce(pstart, '') = '' OR upper(p."ProviderName") >= upper(pstart)) AND (coalesce(pstop, 'zzz') = 'zzz' OR upper(p."ProviderName") <= upper(pstop))
+      AND (coalesce(fstart, '') = '' OR upper(f."PrimaryLastName") >= upper(fstart)) AND (coalesce(fstop, 'zzz') = 'zzz' OR upper(f."PrimaryLastName") <= upper(fstop))
+      AND (coalesce(cstart, '') = '' OR upper(c."LastName") >= upper(cstart)) AND (coalesce(cstop, 'zzz') = 'zzz' OR upper(c."LastName") <= upper(cstop))
+      AND (NOT coalesce(certdates, false) OR (f."CertStartDate" <= m + interval '1 month' AND coalesce(f."CertStopDate", 'infinity') >= m))
+      AND (NOT coalesce(childterm, false) OR c."TermDate" IS NULL OR c."TermDate" >= m)
+      AND (NOT coalesce(famterm, false) OR f."TermDate" IS NULL OR f."TermDate" >= m)
+      AND (coalesce(owned, 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = (owned = 1))
+      AND (coalesce(tsstart, 0) = 0 OR EXISTS (SELECT 1 FROM "tblTimeSheet" t WHERE t."ScheduleID" = s."ScheduleID" AND t."TimeSheetID" >= tsstart
+           AND (coalesce(tsstop, 0) = 0 OR t."TimeSheetID" <= tsstop)))
+$$;
+
+-- The default attendance sheet: each day of each sheet's month with whether the schedule covers it, the schedule's
+-- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family, provider and agency.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" text, "MonthName" text,
+               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
+               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
+               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
+               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
+               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
+               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text)
+LANGUAGE sql STABLE AS $$
+    WITH t AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+                   "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
+                   "criProviderStop", "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop",
+                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter")),
+         d AS (SELECT t.*, (SELECT array_agg(dd."DayID") FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
+                            WHERE sd."ScheduleID" = t."ScheduleID") days
+               FROM t)
+    SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
+           'Schedule ' || d."ScheduleID", to_char(d."MonthStart", 'MM/YYYY'), to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
+           NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
+           1 = ANY (coalesce(d.days, '{}')), 2 = ANY (coalesce(d.days, '{}')), 3 = ANY (coalesce(d.days, '{}')), 4 = ANY (coalesce(d.days, '{}')),
+           5 = ANY (coalesce(d.days, '{}')), 6 = ANY (coalesce(d.days, '{}')), 7 = ANY (coalesce(d.days, '{}')),
+           false, false, false, false, false, false, false,
+           c."ChildID", c."FirstName", c."LastName", extract(year FROM age(d."MonthStart", c."BirthDate"))::int, f."FamilyID",
+           CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", pg."ProgramCode", p."ProviderID",
+           p."ProviderName", p."ProviderAPID", pt."ProviderType", p."Phone",
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress2" ELSE p."Address2" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
+           a."AgencyName", a."Address1", a."Phone", a."LogoFile", f."PrimaryFirstName", f."PrimaryLastName", sp."FirstName", sp."LastName",
+           a."City", a."State", a."ZipCode"
+    FROM d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID" JOIN "tblChild" c ON c."ChildID" = d."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = d."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = d."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = d."ProgramID"
+    LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
+    WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
+       OR coalesce("criTimeSheetIDStart", 0) <> 0
+    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
+$$;
+
+-- The number of attendance sheets the criteria select (the screen's count before printing).
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criReportFormatID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProviderSpecialistID" integer DEFAULT 0,
+    "criPaymentTechnicianID" integer DEFAULT 0, OUT "TimeSheetCount" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::int FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+        "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
+        "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop", "criProgramGroupID",
+        "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter") t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
+      AND (coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0)
+$$;
+
+-- The sheets the criteria select, counted per provider.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_CountByProvider"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "TimeSheetCount" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderID", p."ProviderName", count(*)
+    FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+        "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
+        "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop", "criProgramGroupID",
+        "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter") t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0
+    GROUP BY p."ProviderID", p."ProviderName" ORDER BY p."ProviderName"
+$$;
+
+-- The attendance sheet due date for a service month's stop date: the system option TimeSheetDueDay (day of the
+-- following month, default 5).
+CREATE OR REPLACE FUNCTION "spGetTimeSheetDueDate"("criStopDate" timestamp DEFAULT NULL, OUT "DueDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (date_trunc('month', coalesce("criStopDate", now())) + interval '1 month'
+            + (coalesce((SELECT nullif(o."OptionValue", '') FROM "tlkpOption" o WHERE o."OptionName" = 'TimeSheetDueDay'), '5')::int - 1) * interval '1 day')::timestamp
+$$;
+
+-- The attendance sheet format of a program group.
+CREATE OR REPLACE FUNCTION "spGetTimeSheetFormat"("criProgramGroupID" integer DEFAULT 0, OUT "TimeSheetReportFormatID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT g."TimeSheetReportFormatID" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"
 $$;
