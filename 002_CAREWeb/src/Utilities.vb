@@ -784,8 +784,8 @@ Public Module Utilities
         Dim criDateFrom As Date? = CDate(DefaultIfEmpty(form("VoucherDateFrom"), Nothing))
         Dim criDAteTo As Date? = CDate(DefaultIfEmpty(form("VoucherDateTo"), Nothing))
 
-        result.Add(New SqlClient.SqlParameter("@crivoucherDateFrom", DefaultIfEmpty(FixDataType(If(criDateFrom = Nothing, Nothing, criDateFrom), 31), DBNull.Value)))
-        result.Add(New SqlClient.SqlParameter("@crivoucherDateTo", DefaultIfEmpty(FixDataType(If(criDAteTo = Nothing, Nothing, criDAteTo), 31), DBNull.Value)))
+        result.Add(New SqlClient.SqlParameter("@crivoucherDateFrom", DefaultIfEmpty(FixDataType(If(criDateFrom = Date.MinValue, Nothing, criDateFrom), 31), DBNull.Value)))
+        result.Add(New SqlClient.SqlParameter("@crivoucherDateTo", DefaultIfEmpty(FixDataType(If(criDAteTo = Date.MinValue, Nothing, criDAteTo), 31), DBNull.Value)))
 
 
         result.Add(New SqlClient.SqlParameter("@criVoid", DefaultIfEmpty(FixDataType(form("Void"), 20), 0)))

@@ -162,15 +162,16 @@ LANGUAGE sql STABLE AS $$
                 ELSE "ppChildDivision"("criUserID", "criChildID") END
 $$;
 
--- Payments already queued or vouchered (not void) for the child at the provider over any of the dates: their count.
-CREATE OR REPLACE FUNCTION "ppDuplicates"(child integer, prov integer, prog integer, d1 timestamp, d2 timestamp, fixedonly boolean)
+-- Payments already queued or vouchered (not void) for the child at the provider over any of the dates: their count;
+-- fixed payments (those with no schedule) or the others.
+CREATE OR REPLACE FUNCTION "ppDuplicates"(child integer, prov integer, prog integer, d1 timestamp, d2 timestamp, fixed boolean)
 RETURNS integer LANGUAGE sql STABLE AS $$
     SELECT ((SELECT count(*) FROM "tblProviderPaymentQueue" q WHERE q."ChildID" = child AND q."ProviderID" = prov
                 AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog) AND q."StartDate" <= d2 AND q."StopDate" >= d1
-                AND (NOT fixedonly OR q."ScheduleID" IS NULL))
+                AND (q."ScheduleID" IS NULL) = fixed)
           + (SELECT count(*) FROM "tblAPLedger" l WHERE l."ChildID" = child AND l."ProviderID" = prov AND NOT l."Void"
                 AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog) AND l."StartDate" <= d2 AND l."StopDate" >= d1
-                AND l."Total" > 0 AND (NOT fixedonly OR l."ScheduleID" IS NULL)))::integer
+                AND l."Total" > 0 AND (l."ScheduleID" IS NULL) = fixed))::integer
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_DuplicatePayment"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
@@ -536,7 +537,7 @@ LANGUAGE sql STABLE AS $$
     SELECT least(count(*), 255)::smallint FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criStartDate",
         "criStopDate", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
         "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
-    WHERE "ppDuplicates"(q."ChildID", q."ProviderID", q."ProgramID", q."StartDate", q."StopDate", false) > 1
+    WHERE "ppDuplicates"(q."ChildID", q."ProviderID", q."ProgramID", q."StartDate", q."StopDate", q."ScheduleID" IS NULL) > 1
 $$;
 
 -- Marks the selected rows as being processed by the user (those no one else holds).

@@ -1,0 +1,281 @@
+Imports System.Data.Entity.Core.EntityClient
+Imports System.IO
+Imports CAREData
+Imports CAREData.ModelValidation
+
+''' <summary>
+''' The provider payment screens (J086-J090) over HTTP as the administrator, each on its own case: a family in the
+''' seeded division, a child aged three, a provider, a program and a schedule from 1 October 2026 paying 50 a day full
+''' time (30 part time) with a family co-payment of 5 (3), eight hours a day on weekdays; an RMR of 45 a full-time day;
+''' three days of attendance (8, 8 and 3 hours); a fixed payment of 100 a month from September 2026.
+''' </summary>
+<Collection("Site")>
+Public Class PaymentScreenTests
+    Private ReadOnly Site As SiteFixture
+    Private Const Area As String = "/ProviderPayment/"
+    Private Const October As String = "StartDate=10/1/2026&StopDate=10/31/2026"
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+    End Sub
+
+    <Fact>
+    Public Sub ProviderPaymentEntryCalculatesFromTheScheduleAndSubmitsToTheQueue()
+        Dim c = PaymentCase.Create()
+        Assert.Contains("Provider Payment Entry", Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"))
+        Dim entry = $"View=0&ChildID={c.Child}&ProviderID={c.Provider}&{October}"
+        Assert.Contains("""isValidRights"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=1"))
+        ' 22 weekdays at the RMR (45, not the schedule's 50) less the co-payment of 5 a day.
+        Dim detail = Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026")
+        Assert.Contains("<td class=""rate"">45.00</td><td class=""units"">22.0000</td><td class=""total"">880.00</td>", detail)
+        Assert.Contains("Family fee 110.00", detail)
+        Assert.Contains("""duplicatePymnt"":0", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
+
+        Dim index = Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/SubmitPayment?PPEntryView=0", entry & "&ControlNumber=PE" & c.Child)
+        Assert.Contains("Submitted under control number PE" & c.Child, index)
+        Assert.Equal(880D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ControlNumber"" = 'PE{c.Child}'")))
+        Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
+    End Sub
+
+    <Fact>
+    Public Sub FixedPaymentEntryCalculatesAndSubmitsAMonthlyPayment()
+        Dim c = PaymentCase.Create()
+        Assert.Contains("Fixed Payment Entry", Site.GetPage(Area & "FixedPaymentEntry"))
+        Dim entry = $"ProviderID={c.Provider}&ChildID={c.Child}&StartDate=10/1/2026&StopDate=11/30/2026"
+        Site.Post(Area & "FixedPaymentEntry/CalculatePayment", "ProviderID", c.Provider, "ChildID", c.Child, "StartDate", "10/1/2026", "StopDate", "11/30/2026")
+        Assert.Contains("<td class=""total"">200.00</td>", Site.GetPage(Area & "FixedPaymentEntry/ShowDetail?" & entry))
+        Assert.Contains("""duplicatePymnt"":0", Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/CheckDuplicatePayment", entry))
+
+        Assert.Contains("Submitted under control number FX" & c.Child, Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/SubmitPayments", entry & "&ControlNumber=FX" & c.Child))
+        Assert.Equal(200D, CDec(PaymentCase.Scalar($"SELECT ""Total"" FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ScheduleID"" IS NULL")))
+        Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/CheckDuplicatePayment", entry))
+    End Sub
+
+    <Fact>
+    Public Sub QueueIsLockedOneItemHeldAndTheRestPostedToAVoucher()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        Site.Post(Area & "ProviderPaymentQueue/AddPPQLock")
+        Try
+            Assert.Contains("The queue is locked by", Site.GetPage(Area & "ProviderPaymentQueue"))
+            Dim criteria = $"divisionID=0&childID={c.Child}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"
+            Dim detail = Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria)
+            Assert.Equal(2, CountOf(detail, "class=""queue-row"""))
+            Assert.Contains("<span id=""Total"">1,080.00</span>", detail)
+
+            ' Hold the fixed payment; the queue shows it held, and posting takes the rest.
+            Site.Post(Area & "ProviderPaymentQueue/Hold", "providerID", c.Provider, "childID", c.Child, "programID", c.Program,
+                      "startDate", "10/1/2026", "stopDate", "11/30/2026", "userID", "1")
+            Assert.Contains("<span id=""TotalOnHold"">200.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
+            Site.Post(Area & "ProviderPaymentQueue/Post", "divisionID", "0", "childID", c.Child, "payFamily", "2", "onHold", "2", "fixedPayments", "2",
+                      "methodOfPayment", "0", "voucherDate", "12/1/2026")
+            Assert.Equal(880D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child} AND ""LedgerDate"" = '2026-12-01'")))
+            Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(DISTINCT ""VoucherID"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}")))
+            Assert.Equal(True, CBool(PaymentCase.Scalar($"SELECT bool_and(""OnHold"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
+        Finally
+            Site.Post(Area & "ProviderPaymentQueue/DeletePPQLock")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HistoryFindsTheVoucherExportsItToTheFileAndVoidsIt()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        Dim exportFile = Path.Combine(Site.Root, ".run", "export", "Voucher" & c.Child & ".txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(exportFile))
+        PaymentCase.Scalar("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('VoucherExportFormat', 'ExportFileSummaryReport', 'VoucherExportToFile', 'DefaultExportFile');
+            INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('VoucherExportFormat', '3'), ('ExportFileSummaryReport', 'False'),
+            ('VoucherExportToFile', 'True'), ('DefaultExportFile', '" & exportFile & "')")
+
+        Dim criteria = $"DivisionID=0&ChildID={c.Child}&ProgramID=0&ProviderCategory=0&MethodOfPayment=0&Void=0&Exported=0&ExportedForDirectDeposit=0&Payee=2&FixedPayments=2&DisplayPreviouslyPrintedChecks=0&DataSource=1&VoucherDateFrom=12/1/2026&VoucherDateTo=12/31/2026"
+        Dim summary = Site.GetPage(Area & "ProviderPaymentHistory/ShowSummary?" & criteria)
+        Assert.Equal(2, CountOf(summary, "class=""voucher-row"""))
+        Assert.Contains("<span id=""GrandTotal"">1,080.00</span>", summary)
+
+        Dim form = Site.GetPage(Area & "ProviderPaymentHistory/ShowExportForm?" & criteria)
+        Dim fields = String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).
+                                  Select(Function(m) m.Groups(1).Value & "=" & Uri.EscapeDataString(Net.WebUtility.HtmlDecode(m.Groups(2).Value))))
+        Assert.Contains("""duplicate"":false", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/CheckDuplicateExport", fields))
+        Assert.Contains("File exported successfully.", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/Export", fields))
+        Dim exported = File.ReadAllText(exportFile)
+        Assert.Contains("PROVIDER T" & c.Tag.ToUpper() & "1080.0000", exported)
+        Assert.Contains("""duplicate"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/CheckDuplicateExport", fields))
+
+        Site.Post(Area & "ProviderPaymentHistory/Void", "batchID", c.Batch, "voucherID", c.Voucher, "setVoid", "True", "dataSource", "1")
+        Assert.Equal(2, CountOf(Site.GetPage(Area & "ProviderPaymentHistory/ShowSummary?" & criteria.Replace("Void=0", "Void=1")), "class=""voucher-row"""))
+    End Sub
+
+    <Fact>
+    Public Sub CheckRegisterListsAPrintedCheckReconcilesAndVoidsIt()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        Dim number = 5000 + CInt(c.Child) Mod 100000
+        Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number + 1}) RETURNING ""BankAccountID""")
+        Dim check = PaymentCase.Scalar($"INSERT INTO ""tblCheck"" (""CheckNumber"", ""BankAccountID"", ""CheckDate"", ""CheckPrintedDate"", ""DirectDeposit"", ""Void"", ""Reconciled"")
+            VALUES ({number}, {bank}, '2026-12-02', '2026-12-02', false, false, false) RETURNING ""CheckID""")
+        PaymentCase.Scalar($"UPDATE ""tblAPLedger"" SET ""CheckID"" = {check} WHERE ""ChildID"" = {c.Child}")
+
+        Assert.Contains("Check Register", Site.GetPage(Area & "CheckRegister"))
+        Dim list = $"CheckRegister/ShowList?bankAccountID={bank}&checkDateFrom=12/1/2026&checkDateTo=12/31/2026&void=0&cleared=0&dataSource=1"
+        Dim page = Site.GetPage(Area & list)
+        Assert.Contains($"<td>{number}</td><td>Provider T{c.Tag}</td>", page)
+        Assert.Contains("<span id=""NonReconciledTotal"">1,080.00</span>", page)
+        Assert.Contains($"""nextNumber"":{number + 1}", Site.GetPage(Area & $"CheckRegister/NextCheckNumber?bankAccountID={bank}"))
+
+        Site.Post(Area & "CheckRegister/Reconcile", "CheckID", check.ToString(), "IsReconcile", "True", "dataSource", "1")
+        Assert.Contains("<span id=""ReconciledTotal"">1,080.00</span>", Site.GetPage(Area & list))
+        Dim detail = Site.GetPage(Area & $"CheckRegister/Detail?CheckID={check}&dataSource=1&BankCode=B&CheckNumber={number}&PayeeName=P&CheckDate=12/2/2026&PrintDate=12/2/2026")
+        Assert.Contains("<span id=""CheckTotal"">1,080.00</span>", detail)
+        Assert.Contains($"<td>{c.Batch}</td><td>{c.Voucher}</td>", detail)
+
+        Site.Post(Area & "CheckRegister/Void", "CheckID", check.ToString(), "dataSource", "1")
+        Assert.Contains("<td>Yes</td><td>Yes</td><td>1,080.00</td>", Site.GetPage(Area & list))
+    End Sub
+
+    Private Shared Function CountOf(text As String, part As String) As Integer
+        Return (text.Length - text.Replace(part, "").Length) \ part.Length
+    End Function
+End Class
+
+''' <summary>The rules the payment screens rest on, through the data layer and the procedures.</summary>
+Public Class PaymentRuleTests
+
+    <Fact>
+    Public Sub CalculationCountsAttendanceOrScheduleAndComparesTheRateWithTheRMR()
+        Dim c = PaymentCase.Create()
+        Using db As New CAREEntities
+            Dim repository As New ProviderPaymentEntryRepository(db, "admin")
+            ' Attendance: three days (8, 8 and 3 hours, 19 / 3 a day: full time) at the RMR of 45, less 5 a day.
+            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, True)
+            Dim byAttendance = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
+            Assert.Equal({45D, 3D, 120D}, {byAttendance.Rate, byAttendance.Units, byAttendance.Total})
+            Assert.True(byAttendance.RMRCapped)
+
+            ' An RMR above the schedule's rate leaves the rate; four hours a day is part time (30, co-payment 3).
+            PaymentCase.Scalar($"UPDATE ""tlkpRegionalMarketRate"" SET ""Rate"" = 60 WHERE ""RateTypeID"" = 2 AND ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM ""tblProvider"" WHERE ""ProviderID"" = {c.Provider})")
+            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
+            Dim bySchedule = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
+            Assert.Equal({50D, 22D, 990D}, {bySchedule.Rate, bySchedule.Units, bySchedule.Total})
+            Assert.False(bySchedule.RMRCapped)
+            PaymentCase.Scalar($"UPDATE ""tblScheduleDetail"" SET ""Hours"" = 4 WHERE ""ScheduleID"" = {c.Schedule}")
+            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
+            Dim partTime = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
+            Assert.Equal({2, 30D, 594D}, {CDec(partTime.CareTimeID), partTime.Rate, partTime.Total})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADuplicatePaymentIsRefusedWithoutTheDuplicateSubmissionRight()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        Dim logon = TestData.NewUser("ProviderPaymentEditForm")
+        PaymentCase.Scalar($"INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") SELECT ""UserID"", 1 FROM ""tlkpUser"" WHERE ""Logon"" = '{logon}'")
+        Using db As New CAREEntities
+            Dim repository As New ProviderPaymentEntryRepository(db, logon)
+            Assert.Equal(CByte(1), repository.CheckDuplicatePayment(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#))
+            Dim refused = Assert.Throws(Of ModelValidationException)(Function() repository.Submit(CInt(c.Child), CInt(c.Provider), Nothing, 0, 0, #10/1/2026#, #10/31/2026#, "DUP", 0))
+            Assert.Equal("You do not have permission to submit duplicate payments.", refused.Message)
+            ' Another month is no duplicate.
+            Assert.Equal(CByte(0), repository.CheckDuplicatePayment(CInt(c.Child), CInt(c.Provider), #12/1/2026#, #12/31/2026#))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PostingMakesOneBatchWithAVoucherForEachPayee()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        ' The fixed payment goes to the family, the schedule's payment to the provider: two payees.
+        PaymentCase.Scalar($"UPDATE ""tblProviderPaymentQueue"" SET ""PayFamily"" = true WHERE ""ChildID"" = {c.Child} AND ""ScheduleID"" IS NULL")
+        Assert.Equal(2, CInt(PaymentCase.Scalar($"SELECT ""sinsAPLedger""(""criDivisionID"" => 0, ""criProviderID"" => {c.Provider}, ""criFixedPayments"" => 2, ""criPostUserID"" => 1)")))
+        Dim ledger = $"FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}"
+        Assert.Equal(1L, CLng(PaymentCase.Scalar("SELECT count(DISTINCT ""BatchID"") " & ledger)))
+        Assert.Equal(2L, CLng(PaymentCase.Scalar("SELECT count(DISTINCT ""VoucherID"") " & ledger)))
+        Assert.Equal(200D, CDec(PaymentCase.Scalar("SELECT sum(""Total"") " & ledger & " AND ""PayFamily"" = 1")))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
+    End Sub
+End Class
+
+''' <summary>A payment case of the tests' own (see PaymentScreenTests) and the SQL that makes and moves it.</summary>
+Friend Class PaymentCase
+    Public Family, Child, Provider, Schedule, Program, Tag As String
+    Public Batch, Voucher As String
+
+    Public Shared Function Create() As PaymentCase
+        Dim c As New PaymentCase With {.Family = TestData.NextID("FamilyID"), .Child = TestData.NextID("ChildID"),
+            .Provider = TestData.NextID("ProviderID"), .Schedule = TestData.NextID("ScheduleID"), .Tag = TestData.UniqueText()}
+        Scalar(CaseSql.Replace("{F}", c.Family).Replace("{C}", c.Child).Replace("{P}", c.Provider).Replace("{S}", c.Schedule).Replace("{T}", c.Tag))
+        c.Program = Scalar($"SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'T{c.Tag}'").ToString()
+        Return c
+    End Function
+
+    ''' <summary>October's payment from the schedule and the fixed payments of October and November, in the queue.</summary>
+    Public Sub Queue()
+        Scalar($"SELECT ""spCalc""(""criChildID"" => {Child}, ""criProviderID"" => {Provider}, ""criStartDate"" => '2026-10-01', ""criStopDate"" => '2026-10-31', ""criUserID"" => 1);
+            SELECT ""sinsProviderPaymentQueue""(""criChildID"" => {Child}, ""criProviderID"" => {Provider}, ""criStartDate"" => '2026-10-01', ""criStopDate"" => '2026-10-31', ""criControlNumber"" => 'Q{Child}', ""criUserID"" => 1);
+            SELECT ""spCalc_FixedPayments""(""criUserID"" => 1, ""criProviderID"" => {Provider}, ""criChildID"" => {Child}, ""criStartDate"" => '2026-10-01', ""criStopDate"" => '2026-11-30');
+            SELECT ""spSubmit_FixedPayments""(""criControlNumber"" => 'F{Child}', ""criProviderID"" => {Provider}, ""criChildID"" => {Child}, ""criUserID"" => 1)")
+    End Sub
+
+    ''' <summary>The queued payments posted as vouchers dated 1 December 2026.</summary>
+    Public Sub Post()
+        Scalar($"SELECT ""sinsAPLedger""(""criDivisionID"" => 0, ""criChildID"" => {Child}, ""criFixedPayments"" => 2, ""criVoucherDate"" => '2026-12-01', ""criPostUserID"" => 1)")
+        Batch = Scalar($"SELECT max(""BatchID"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {Child}").ToString()
+        Voucher = Scalar($"SELECT max(""VoucherID"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {Child}").ToString()
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first value it returns.</summary>
+    Public Shared Function Scalar(sql As String) As Object
+        Using db As New CAREEntities
+            Dim connection = CType(db.Connection, EntityConnection).StoreConnection
+            connection.Open()
+            Using command = connection.CreateCommand()
+                command.CommandText = sql
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Const CaseSql As String = "
+INSERT INTO ""tlkpRateType"" (""RateTypeID"", ""RateType"") VALUES (1, 'Hourly'), (2, 'Daily'), (3, 'Weekly'), (4, 'Monthly') ON CONFLICT DO NOTHING;
+INSERT INTO ""tlkpCareTime"" (""CareTimeID"", ""CareTime"", ""HoursStart"", ""HoursStop"") VALUES (1, 'Full time', 5, 24), (2, 'Part time', 0, 5)
+    ON CONFLICT (""CareTimeID"") DO UPDATE SET ""HoursStart"" = excluded.""HoursStart"", ""HoursStop"" = excluded.""HoursStop"";
+SELECT setval(pg_get_serial_sequence('""tlkpRateType""', 'RateTypeID'), (SELECT max(""RateTypeID"") FROM ""tlkpRateType""));
+SELECT setval(pg_get_serial_sequence('""tlkpCareTime""', 'CareTimeID'), (SELECT max(""CareTimeID"") FROM ""tlkpCareTime""));
+INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES ('T{T}', false);
+INSERT INTO ""tlkpRMRDescription"" (""RMRDescription"") VALUES ('T{T}');
+INSERT INTO ""tlkpAgeBracket"" (""AgeBracket"", ""MinAge"", ""MaxAge"") VALUES ('T{T}', 0, 13);
+INSERT INTO ""tlkpPaymentType"" (""PaymentType"", ""PaymentTypeCode"", ""ShowTSE"") VALUES ('T{T}', 'T', true);
+INSERT INTO ""tlkpAgeGroup"" (""AgeGroup"", ""AgeGroupCode"") VALUES ('T{T}', 'T');
+INSERT INTO ""tblProgram"" (""ProgramName"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"")
+    SELECT 'T{T}', false, ""RMRDescriptionID"", false FROM ""tlkpRMRDescription"" WHERE ""RMRDescription"" = 'T{T}';
+INSERT INTO ""tlkpRegionalMarketRate"" (""RMRDescriptionID"", ""EffectiveDate"", ""ProviderTypeID"", ""AgeBracketID"", ""CareTimeID"", ""RateTypeID"", ""Rate"")
+    SELECT d.""RMRDescriptionID"", '2026-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", 1, 2, 45
+    FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b
+    WHERE d.""RMRDescription"" = 'T{T}' AND t.""ProviderType"" = 'T{T}' AND b.""AgeBracket"" = 'T{T}';
+INSERT INTO ""tblFamily"" (""FamilyID"", ""DivisionID"", ""PrimaryFirstName"", ""PrimaryLastName"", ""WaiveFee"", ""Spanish"", ""SingleParent"", ""Paperless"",
+    ""SSNConsent"", ""Certified"", ""OnAid"", ""NoLongerOnAid"", ""TwoParent"", ""SecondaryAddSMS"", ""PrimaryAddSMS"")
+    VALUES ({F}, 1, 'Pat', 'T{T}', false, false, false, false, false, false, false, false, false, false, false);
+INSERT INTO ""tblChild"" (""FamilyID"", ""ChildID"", ""FirstName"", ""LastName"", ""BirthDate"", ""ConcurrentCare"", ""LOA"", ""FosterChild"", ""GuardianChild"",
+    ""Exclude9600"", ""CD9608OnFile"", ""EntryDate"", ""ExcludeFromFoodProgram"") VALUES ({F}, {C}, 'Ann', 'T{T}', '2023-06-01', false, false, false, false, false, false, now(), false);
+INSERT INTO ""tblProvider"" (""ProviderID"", ""ProviderTypeID"", ""ProviderCategory"", ""ProviderName"", ""HoldPayments"", ""AbsenceCharge"", ""FCCNetwork"", ""Relative"",
+    ""Denied"", ""SpanishSpeaking"", ""Paperless"", ""TrustlineApproval"", ""AgencyOwnedCenter"", ""Purge"", ""ICReport"", ""RMRDescriptionID"", ""LimitPrograms"", ""InitialSave"",
+    ""Address1"", ""City"", ""State"", ""ZipCode"")
+    SELECT {P}, t.""ProviderTypeID"", 1, 'Provider T{T}', false, false, false, false, false, false, false, false, false, false, false, d.""RMRDescriptionID"", 0, false,
+           '1 Main St', 'Springfield', 'CA', '90000'
+    FROM ""tlkpProviderType"" t, ""tlkpRMRDescription"" d WHERE t.""ProviderType"" = 'T{T}' AND d.""RMRDescription"" = 'T{T}';
+INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"") SELECT {C}, ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'T{T}';
+INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""StartDate"", ""PrimaryProvider"", ""IncludeInProjection"", ""IncludeInFamilyFee"", ""PayFamily"",
+    ""Related"", ""SiblingDiscount"", ""PayActual"", ""PayEnrolled"", ""Premium"", ""SpecialNeedsRMRMultiplier"", ""UseCurrentDate"", ""EntryDate"", ""AgeGroupID"")
+    SELECT {S}, {C}, {P}, '2026-10-01', true, true, true, false, false, false, false, false, false, false, false, now(), ""AgeGroupID"" FROM ""tlkpAgeGroup"" WHERE ""AgeGroup"" = 'T{T}';
+INSERT INTO ""tblScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""Variable"", ""Hours"", ""Evening"", ""Weekend"", ""RateTypeID"", ""FullTimeRate"", ""PartTimeRate"",
+    ""FullTimeCoPay"", ""PartTimeCoPay"", ""ProgramID"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"")
+    SELECT {S}, t.""PaymentTypeID"", false, 8, false, false, 2, 50, 30, 5, 3, g.""ProgramID"", false, false, false, false, false
+    FROM ""tlkpPaymentType"" t, ""tblProgram"" g WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}';
+INSERT INTO ""tblAttendanceHistory"" (""ChildID"", ""ProviderID"", ""AttendanceDate"", ""TotalHours"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
+    VALUES ({C}, {P}, '2026-10-05', 8, false, false, false, false), ({C}, {P}, '2026-10-06', 8, false, false, false, false), ({C}, {P}, '2026-10-07', 3, false, false, false, false);
+INSERT INTO ""tblFixedPayment"" (""ChildID"", ""ProviderID"", ""ProgramID"", ""Description"", ""Amount"", ""StartDate"", ""Recurrence"", ""PaymentTypeID"")
+    SELECT {C}, {P}, g.""ProgramID"", 'Supplies', 100, '2026-09-01', 1, t.""PaymentTypeID""
+    FROM ""tlkpPaymentType"" t, ""tblProgram"" g WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}';"
+End Class
