@@ -21,17 +21,6 @@ LANGUAGE sql STABLE AS $$
                              WHERE c."ChildID" = child AND "ppUserDivision"(uid, f."DivisionID")) THEN 1 ELSE 0 END
 $$;
 
--- Rights the user's provider restrictions give on a family: the least of those on the providers scheduled for its
--- children (NULLs when none restricts), as SecurityValidator.CheckUserDataRestrictionRights reads them.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN
-        (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- The regional market rate (RMR) for the RMR description of the program (the provider's, where the program uses
 -- the provider's), the provider's type, the child's age bracket, the care time and the rate type, as of a date
 -- (ValidateRMR.ReturnRMR); NULL when none is set.
