@@ -139,7 +139,11 @@ Public Class PaymentScreenTests
     End Function
 End Class
 
-''' <summary>The rules the payment screens rest on, through the data layer and the procedures.</summary>
+''' <summary>
+''' The rules the payment screens rest on, through the data layer and the procedures. In the site's collection: the
+''' site's start reloads the procedures, which a calculation running beside it would lose.
+''' </summary>
+<Collection("Site")>
 Public Class PaymentRuleTests
 
     <Fact>

@@ -248,6 +248,79 @@ BEGIN
 END
 $$;
 
+-- The recorded attendance of the days is copied out for editing (tmpAttendanceHistoryDetail), replacing earlier copies.
+CREATE OR REPLACE FUNCTION "sinsAttendanceHistoryDetail_Temp"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH days AS (SELECT a."AttendanceHistoryID" AS id FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID"
+                  AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"),
+    d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT id FROM days) RETURNING 1),
+    i AS (INSERT INTO "tmpAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID", "ScheduleDetailID",
+              "RateTypeID", "FullTimeRate", "PartTimeRate", "Pay", "EveningWeekendPercentageWeekly", "EveningWeekendPercentageMonthly")
+          SELECT x."AttendanceHistoryID", x."TimeIn", x."TimeOut", x."Hours", x."ProgramID", x."ClassroomID", x."ScheduleDetailID", x."RateTypeID",
+                 x."FullTimeRate", x."PartTimeRate", x."Pay", x."EveningWeekendPercentageWeekly", x."EveningWeekendPercentageMonthly"
+          FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" IN (SELECT id FROM days) AND (SELECT count(*) FROM d) >= 0
+          RETURNING 1)
+    SELECT count(*)::integer FROM i
+$$;
+
+-- Attendance as the schedule sets it, for each scheduled day of the dates that has none: its hours and times.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_DefaultAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH sd AS (
+        SELECT d.*, g::date AS day FROM "tblSchedule" s JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID" AND NOT d."FixedFee",
+             generate_series(greatest("criStartDate", s."StartDate"), least("criStopDate", coalesce(s."StopDate", "criStopDate")), interval '1 day') g
+        WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID" AND coalesce(d."Hours", 0) > 0
+          AND CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID")
+                   THEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID" AND dd."DayID" = extract(dow FROM g) + 1)
+                   ELSE extract(isodow FROM g) <= 5 END
+          AND NOT EXISTS (SELECT 1 FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date)),
+    h AS (INSERT INTO "tblAttendanceHistory" ("ChildID", "ProviderID", "AttendanceDate", "TotalHours", "Breakfast", "Lunch", "Snack", "Dinner")
+          SELECT DISTINCT ON (day) "criChildID", "criProviderID", day, "Hours", "Breakfast", "Lunch", "Snack", "Dinner" FROM sd ORDER BY day, "ScheduleDetailID"
+          RETURNING "AttendanceHistoryID", "AttendanceDate"),
+    x AS (INSERT INTO "tblAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ScheduleDetailID", "RateTypeID",
+              "FullTimeRate", "PartTimeRate", "Pay", "ManualEntry")
+          SELECT DISTINCT ON (h."AttendanceHistoryID") h."AttendanceHistoryID", h."AttendanceDate" + sd."StartTime"::time, h."AttendanceDate" + sd."StopTime"::time,
+                 sd."Hours", sd."ProgramID", sd."ScheduleDetailID", sd."RateTypeID", sd."FullTimeRate", sd."PartTimeRate", true, false
+          FROM h JOIN sd ON sd.day = h."AttendanceDate"::date ORDER BY h."AttendanceHistoryID", sd."ScheduleDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM x
+$$;
+
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_CheckAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID"
+        AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+$$;
+
+-- The days of attendance being edited: each day's times (tmpAttendanceHistoryDetail) beside the enrolled ones of the
+-- schedule detail, its absence and its week of the month.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer, "AbsenceType" text,
+    "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp, "Hours" numeric,
+    "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean, "ScheduleID" integer,
+    "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "AttendanceID" integer, "Week" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT t."AttendanceHistoryDetailID", a."AttendanceDate", trim(to_char(a."AttendanceDate", 'Day')),
+           coalesce(ab."AbsenceTypeID", 0)::integer, at."AbsenceType", sd."StartTime", sd."StopTime", sd."Hours", t."TimeIn", t."TimeOut",
+           coalesce(t."Hours", a."TotalHours"), t."ProgramID", p."ProgramName", coalesce(t."ClassroomID", a."ClassroomID"), c."ClassName",
+           t."ScheduleDetailID" IS NOT NULL AND sd."ScheduleDetailID" IS NOT NULL, sd."ScheduleID", t."ScheduleDetailID", t."RateTypeID"::integer,
+           rt."RateType", t."FullTimeRate", t."PartTimeRate", a."AttendanceHistoryID", ((extract(day FROM a."AttendanceDate")::integer - 1) / 7) + 1
+    FROM "tblAttendanceHistory" a
+    LEFT JOIN "tmpAttendanceHistoryDetail" t ON t."AttendanceHistoryID" = a."AttendanceHistoryID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleDetailID" = t."ScheduleDetailID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = t."ProgramID"
+    LEFT JOIN "tblClassroom" c ON c."ClassroomID" = coalesce(t."ClassroomID", a."ClassroomID")
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = t."RateTypeID"
+    LEFT JOIN LATERAL (SELECT x."AbsenceTypeID" FROM "tblChildAbsence" x WHERE x."ChildID" = a."ChildID"
+                       AND a."AttendanceDate" BETWEEN x."AbsenceStartDate" AND x."AbsenceStopDate" LIMIT 1) ab ON true
+    LEFT JOIN "tlkpAbsenceType" at ON at."AbsenceTypeID" = ab."AbsenceTypeID"
+    WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+    ORDER BY a."AttendanceDate", t."AttendanceHistoryDetailID"
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d

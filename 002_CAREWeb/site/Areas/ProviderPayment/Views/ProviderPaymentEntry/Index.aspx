@@ -14,9 +14,10 @@
     <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields() %><input type="submit" value="Show payments" /></form>
     <form method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields() %>
-        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="3"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
+        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
+    <form method="get" action="<%= Url.Action("NewDetail") %>"><% fields() %><input type="submit" value="New payment line" /></form>
     <form method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
     <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>">
         <% fields() %>
