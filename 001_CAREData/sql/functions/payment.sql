@@ -321,6 +321,67 @@ LANGUAGE sql STABLE AS $$
     ORDER BY a."AttendanceDate", t."AttendanceHistoryDetailID"
 $$;
 
+-- The notes typed with the payment go on the calculated payments for the dates.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateNotes"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaymentNotes" text DEFAULT NULL,
+    "criFamilySpecialistsNotes" text DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblTimeSheetResult" SET "Notes" = coalesce(nullif("criPaymentNotes", ''), "Notes"),
+                   "FamilySpecialistNotes" = coalesce(nullif("criFamilySpecialistsNotes", ''), "FamilySpecialistNotes")
+               WHERE "ChildID" = "criChildID" AND "ProviderID" = "criProviderID" AND "StartDate" <= "criStopDate" AND "StopDate" >= "criStartDate" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- Attendance being edited for the dates is dropped (tmpAttendanceHistoryDetail).
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT a."AttendanceHistoryID" FROM "tblAttendanceHistory" a
+                   WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate")
+               RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+-- The share of the schedule's hours of the payment type that fall in evenings or weekends, in percent.
+CREATE OR REPLACE FUNCTION "TimeSheetEdit_CalculateEveningWeekendPercent"("criScheduleID" integer DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL)
+RETURNS TABLE ("Percent" numeric) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(round(100 * sum(coalesce(d."WeeklyHours", d."Hours", 0)) FILTER (WHERE d."Evening" OR d."Weekend")
+                          / nullif(sum(coalesce(d."WeeklyHours", d."Hours", 0)), 0), 2), 0)
+    FROM "tblScheduleDetail" d WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criPaymentTypeID", 0) = 0 OR d."PaymentTypeID" = "criPaymentTypeID")
+$$;
+
+-- The most units the dates allow for a weekly rate (a fifth of the days) or a monthly one (each month's share of days).
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_ValidateUnits"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criRateTypeCode" text DEFAULT NULL)
+RETURNS TABLE ("Units" numeric) LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN "criRateTypeCode" IN ('3', '03') THEN round(("criStopDate"::date - "criStartDate"::date + 1) * 0.2, 2)
+                ELSE (SELECT sum(round((least("criStopDate"::date, (m + interval '1 month - 1 day')::date) - greatest("criStartDate"::date, m::date) + 1)
+                                       / extract(day FROM m + interval '1 month - 1 day'), 2))
+                      FROM generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m) END
+$$;
+
+-- Days of the dates the child was absent.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_AbsenceCount"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Total" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(DISTINCT g::date)::integer FROM "tblChildAbsence" x,
+        generate_series(greatest(x."AbsenceStartDate", "criStartDate"), least(x."AbsenceStopDate", "criStopDate"), interval '1 day') g
+    WHERE x."ChildID" = "criChildID"
+$$;
+
+-- A payment the child's program groups do not allow yet: 1 for a future month, 2 for the present one.
+CREATE OR REPLACE FUNCTION "PPEntry_ValidateCalculationDates"("criDivisionID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL) RETURNS TABLE ("ChildID" integer, "TSEPreventDate" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "criChildID", max(CASE WHEN g."TSEPreventFutureMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) + interval '1 month' THEN 1
+                                  WHEN g."TSEPreventPresentMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) THEN 2 END)
+    FROM "tlnkChildProgram" cp JOIN "tblProgram" p ON p."ProgramID" = cp."ProgramID" JOIN "tlkpProgramGroup" g ON g."ProgramGroupID" = p."ProgramGroupID"
+    WHERE cp."ChildID" = "criChildID" AND (coalesce("criProgramID", 0) = 0 OR cp."ProgramID" = "criProgramID")
+    HAVING max(CASE WHEN g."TSEPreventFutureMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) + interval '1 month' THEN 1
+                    WHEN g."TSEPreventPresentMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) THEN 2 END) IS NOT NULL
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d

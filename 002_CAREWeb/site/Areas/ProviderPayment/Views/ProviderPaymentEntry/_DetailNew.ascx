@@ -15,8 +15,8 @@
     <label>Rate <input type="text" name="Rate" value="<%= Model.Rate %>" /></label>
     <label>Units <input type="text" name="Units" value="<%= Model.Units %>" /></label>
     <% If editing Then %><label>Total <input type="text" name="Total" value="<%= Model.Total %>" /></label><% End If %>
-    <% For Each flag In {"Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner"} %>
-    <label><%= Html.CheckBox(flag, CBool(CallByName(Model, flag, CallType.Get))) %> <%= flag %></label>
+    <% For Each flag In New Dictionary(Of String, Boolean) From {{"Evening", Model.Evening}, {"Weekend", Model.Weekend}, {"Breakfast", Model.Breakfast}, {"Lunch", Model.Lunch}, {"Snack", Model.Snack}, {"Dinner", Model.Dinner}} %>
+    <label><%= Html.CheckBox(flag.Key, flag.Value) %> <%= flag.Key %></label>
     <% Next %>
     <label>Notes <input type="text" name="Notes" value="<%= Html.AttributeEncode(Model.Notes) %>" /></label>
     <input type="submit" value="Save" />
