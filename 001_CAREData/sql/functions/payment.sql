@@ -382,6 +382,18 @@ LANGUAGE sql STABLE AS $$
                     WHEN g."TSEPreventPresentMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) THEN 2 END) IS NOT NULL
 $$;
 
+-- 1 when the month before the dates is paid (queued or vouchered) for the child at the provider, or was not scheduled.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ValidateSubmissionOfPriorMonthPayment"("criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    WITH m AS (SELECT date_trunc('month', "criStartDate") - interval '1 month' AS d1, date_trunc('month', "criStartDate") - interval '1 day' AS d2)
+    SELECT CASE WHEN "ppDuplicates"("criChildID", "criProviderID", 0, m.d1, m.d2, false) > 0
+                  OR NOT EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+                                 AND s."StartDate" <= m.d2 AND coalesce(s."StopDate", m.d1) >= m.d1) THEN 1 ELSE 0 END
+    FROM m
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
