@@ -1006,6 +1006,93 @@ RETURNS TABLE ("ExportFile" text) LANGUAGE sql STABLE AS $$
     SELECT o."OptionValue" FROM "tlkpOption" o WHERE lower(o."OptionName") = 'defaultexportfile' ORDER BY o."OptionID" LIMIT 1
 $$;
 
+-- Direct deposit: each voucher (not void, not yet deposited) of a provider paid by direct deposit the criteria select is
+-- paid by a deposit numbered from criRptCheckNumberStart (else the bank account's next number; tblCheck, DirectDeposit)
+-- and marked exported for direct deposit. A line a deposit: number, date, transit and account number, amount, payee.
+CREATE OR REPLACE FUNCTION "spVoucherExport_DirectDeposit"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criRptBankAccountID" integer DEFAULT NULL, "criRptCheckNumberStart" integer DEFAULT NULL, "criRptCheckDate" timestamp DEFAULT NULL,
+    "criRptPreviouslyPrinted" boolean DEFAULT NULL, "criProviderAddress" integer DEFAULT NULL, "criDuplicateRun" boolean DEFAULT NULL)
+RETURNS TABLE ("DepositNumber" text, "DepositDate" text, "TransitNumber" text, "AccountNumber" text, "Amount" text, "Payee" text)
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    num integer;
+    chk integer;
+BEGIN
+    num := coalesce(nullif("criRptCheckNumberStart", 0), (SELECT b."NextCheckNumber" FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID"), 1);
+    FOR v IN SELECT l."BatchID", l."VoucherID", l."ProviderID", max(l."FamilyID") AS fam, l."PayFamily", sum(l."Total") AS total,
+                    p."BankTransitNumber", p."BankAccountNumber"
+             FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+             WHERE l."DataSource" = 1 AND NOT l."Void" AND NOT l."DirectDepositExport" AND p."DirectDeposit" AND l."PayFamily" = 0
+             GROUP BY l."BatchID", l."VoucherID", l."ProviderID", l."PayFamily", p."BankTransitNumber", p."BankAccountNumber"
+             ORDER BY l."BatchID", l."VoucherID" LOOP
+        INSERT INTO "tblCheck" ("CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
+        VALUES (num, nullif("criRptBankAccountID", 0), coalesce("criRptCheckDate", localtimestamp::date), localtimestamp, true, false, false)
+        RETURNING "CheckID" INTO chk;
+        UPDATE "tblAPLedger" SET "CheckID" = chk, "DirectDepositExport" = true, "DirectDepositExportDate" = localtimestamp
+        WHERE "BatchID" = v."BatchID" AND "VoucherID" = v."VoucherID" AND NOT "Void";
+        "DepositNumber" := num::text; "DepositDate" := to_char(coalesce("criRptCheckDate", localtimestamp), 'MMDDYYYY');
+        "TransitNumber" := coalesce(v."BankTransitNumber", ''); "AccountNumber" := coalesce(v."BankAccountNumber", '');
+        "Amount" := to_char(v.total, 'FM0000000000.00'); "Payee" := "ppPayee"(v."PayFamily", v.fam, v."ProviderID");
+        RETURN NEXT;
+        num := num + 1;
+    END LOOP;
+    UPDATE "tlkpBankAccount" SET "NextCheckNumber" = greatest("NextCheckNumber", num) WHERE "BankAccountID" = "criRptBankAccountID";
+END
+$$;
+
+-- The GEARS export: a line a payment (not void) the criteria select: the family's GEARS client, case, service month,
+-- amount and provider.
+CREATE OR REPLACE FUNCTION "spVoucherExport_GEARS"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("ClientID" text, "CaseNumber" text, "ServiceMonth" text, "Amount" text, "Provider" text)
+LANGUAGE sql STABLE AS $$
+    SELECT rpad(coalesce(f."PrimaryGEARSClientID", ''), 10), rpad(coalesce(c."CaseNumber", ''), 12), to_char(l."StartDate", 'MMYYYY'),
+           to_char(l."Total", 'FM0000000.00'), rpad(coalesce(p."ProviderName", ''), 30)
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID" LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID" LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    WHERE NOT l."Void" ORDER BY l."BatchID", l."VoucherID", l."LedgerID"
+$$;
+
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
 -- option voids whole batches or vouchers).
 CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
