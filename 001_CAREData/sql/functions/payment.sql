@@ -1093,6 +1093,70 @@ LANGUAGE sql STABLE AS $$
     WHERE NOT l."Void" ORDER BY l."BatchID", l."VoucherID", l."LedgerID"
 $$;
 
+-- Garnishments: from each voucher (not void, not paid by a check or deposit, not garnished yet) of a provider with a
+-- garnishment running on the voucher's date, the garnishment's share is taken (GarnishmentType 1: GarnishmentRate
+-- percent of the voucher, else GarnishmentRate itself), up to what is left of GarnishmentTotal, and paid to the
+-- garnishment's payee (PayTo, a provider) on a voucher of its own in the same batch.
+CREATE OR REPLACE FUNCTION "sinsAPLedger_ProviderGarnishment"("criGarnishingUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    amt numeric;
+    n integer := 0;
+BEGIN
+    FOR v IN SELECT l."BatchID", l."VoucherID", min(l."LedgerID") AS first, sum(l."Total") AS total, g."ProviderGarnishmentID" AS gid,
+                    g."GarnishmentType", g."GarnishmentRate", g."GarnishmentTotal", g."PayTo"
+             FROM "tblAPLedger" l JOIN "tblProviderGarnishment" g ON g."ProviderID" = l."ProviderID"
+                  AND l."LedgerDate" BETWEEN g."StartDate" AND g."StopDate" + interval '1 day' - interval '1 second'
+             WHERE NOT l."Void" AND l."CheckID" IS NULL AND l."PayFamily" = 0
+               AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" x WHERE x."BatchID" = l."BatchID" AND x."VoucherID" = l."VoucherID" AND x."ProviderGarnishmentID" IS NOT NULL)
+             GROUP BY l."BatchID", l."VoucherID", g."ProviderGarnishmentID" ORDER BY l."BatchID", l."VoucherID" LOOP
+        amt := least(CASE WHEN v."GarnishmentType" = 1 THEN round(v.total * v."GarnishmentRate" / 100, 2) ELSE v."GarnishmentRate" END,
+                     v."GarnishmentTotal" - coalesce((SELECT sum(x."Total") FROM "tblAPLedger" x WHERE x."ProviderGarnishmentID" = v.gid AND x."Total" > 0 AND NOT x."Void"), 0),
+                     v.total);
+        CONTINUE WHEN amt <= 0;
+        INSERT INTO "tblAPLedger" ("LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID",
+            "ProviderGarnishmentID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total",
+            "InExcessOfMonthlyRMR", "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "Notes")
+        SELECT l."LedgerDate", l."ControlNumber", l."BatchID", s.voucher, CASE WHEN s.voucher = l."VoucherID" THEN l."FamilyID" END,
+               CASE WHEN s.voucher = l."VoucherID" THEN l."ChildID" END, l."ProgramID", s.prov, v.gid, l."StartDate", l."StopDate",
+               l."PaymentTypeID", l."RateTypeID", l."CareTimeID", s.sign * amt, 1, s.sign * amt, false, coalesce("criGarnishingUserID", l."UserID"),
+               false, false, false, 0, false, false, false, false, 'Garnishment'
+        FROM "tblAPLedger" l, (VALUES (v."VoucherID", -1, (SELECT x."ProviderID" FROM "tblAPLedger" x WHERE x."LedgerID" = v.first)),
+                                      ((SELECT "ID" FROM "spGetNextID"('VoucherID')), 1, v."PayTo")) s(voucher, sign, prov)
+        WHERE l."LedgerID" = v.first;
+        n := n + 2;
+    END LOOP;
+    RETURN n;
+END
+$$;
+
+-- Garnishment lines already in the vouchers the criteria select: their count.
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_DuplicateProviderGarnishment"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."ProviderGarnishmentID" IS NOT NULL
+$$;
+
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
 -- option voids whole batches or vouchers).
 CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
