@@ -1157,6 +1157,70 @@ RETURNS integer LANGUAGE sql STABLE AS $$
         "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."ProviderGarnishmentID" IS NOT NULL
 $$;
 
+-- Funding source transfer: the payments of criTransferProgramID (exported between the export dates, where given) the
+-- criteria select, and their move to the program criTransferProgramIDTo (dated, in TransferDate).
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_FundingSourceTransferPaymentList"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criVoucherDateFrom" timestamp DEFAULT NULL, "criVoucherDateTo" timestamp DEFAULT NULL,
+    "criExportStartDate" timestamp DEFAULT NULL, "criExportStopDate" timestamp DEFAULT NULL,
+    "criTransferProgramID" integer DEFAULT NULL)
+RETURNS TABLE ("LedgerDate" timestamp, "ExportDate" timestamp, "StartDate" timestamp, "StopDate" timestamp, "VoucherID" integer,
+    "ProgramName" text, "ChildName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."LedgerDate", l."ExportDate", l."StartDate", l."StopDate", l."VoucherID", p."ProgramName", c."LastName" || ', ' || c."FirstName", l."Total"
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "criVoucherDateFrom",
+        "criVoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID" LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    WHERE NOT l."Void" AND (coalesce("criTransferProgramID", 0) = 0 OR l."ProgramID" = "criTransferProgramID")
+      AND ("criExportStartDate" IS NULL OR l."ExportDate" >= "criExportStartDate") AND ("criExportStopDate" IS NULL OR l."ExportDate" < "criExportStopDate"::date + 1)
+    ORDER BY l."VoucherID", l."LedgerID"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_FundingSourceTransferPayment"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criExportStartDate" timestamp DEFAULT NULL, "criExportStopDate" timestamp DEFAULT NULL,
+    "criTransferProgramID" integer DEFAULT NULL, "criTransferProgramIDTo" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblAPLedger" SET "ProgramID" = "criTransferProgramIDTo", "TransferDate" = localtimestamp
+               WHERE coalesce("criTransferProgramIDTo", 0) <> 0 AND "LedgerID" IN (SELECT l."LedgerID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "criLedgerStartDate",
+        "criLedgerStopDate", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+                   WHERE l."DataSource" = 1 AND NOT l."Void" AND l."ProgramID" = "criTransferProgramID"
+                     AND ("criExportStartDate" IS NULL OR l."ExportDate" >= "criExportStartDate")
+                     AND ("criExportStopDate" IS NULL OR l."ExportDate" < "criExportStopDate"::date + 1)) RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
 -- option voids whole batches or vouchers).
 CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
