@@ -20,20 +20,23 @@ Public Class PaymentScreenTests
     End Sub
 
     <Fact>
-    Public Sub ProviderPaymentEntryCalculatesFromTheScheduleAndSubmitsToTheQueue()
+    Public Sub ProviderPaymentEntryCalculatesFromAttendanceAndSubmitsToTheQueue()
         Dim c = PaymentCase.Create()
         Assert.Contains("Provider Payment Entry", Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"))
+        Dim dates = "startDate=10/1/2026&stopDate=10/31/2026"
+        Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
+        Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))
         Dim entry = $"View=0&ChildID={c.Child}&ProviderID={c.Provider}&{October}"
-        Assert.Contains("""isValidRights"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=1"))
-        ' 22 weekdays at the RMR (45, not the schedule's 50) less the co-payment of 5 a day.
-        Dim detail = Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026")
-        Assert.Contains("<td class=""rate"">45.00</td><td class=""units"">22.0000</td><td class=""total"">880.00</td>", detail)
-        Assert.Contains("Family fee 110.00", detail)
+        Assert.Contains("""isValidRights"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=2"))
+        ' Three days of care (19 hours: full time) at the RMR (45, not the schedule's 50) less the co-payment of 5 a day.
+        Dim detail = Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&{dates}")
+        Assert.Contains("<td class=""rate"">45.00</td><td class=""units"">3.0000</td><td class=""total"">120.00</td>", detail)
+        Assert.Contains("Family fee 15.00", detail)
         Assert.Contains("""duplicatePymnt"":0", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
 
         Dim index = Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/SubmitPayment?PPEntryView=0", entry & "&ControlNumber=PE" & c.Child)
         Assert.Contains("Submitted under control number PE" & c.Child, index)
-        Assert.Equal(880D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ControlNumber"" = 'PE{c.Child}'")))
+        Assert.Equal(120D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ControlNumber"" = 'PE{c.Child}'")))
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
     End Sub
 
@@ -147,27 +150,44 @@ End Class
 Public Class PaymentRuleTests
 
     <Fact>
-    Public Sub CalculationCountsAttendanceOrScheduleAndComparesTheRateWithTheRMR()
+    Public Sub CalculationFromTheScheduleComparesTheRateWithTheRMR()
         Dim c = PaymentCase.Create()
         Using db As New CAREEntities
             Dim repository As New ProviderPaymentEntryRepository(db, "admin")
-            ' Attendance: three days (8, 8 and 3 hours, 19 / 3 a day: full time) at the RMR of 45, less 5 a day.
-            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, True)
-            Dim byAttendance = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
-            Assert.Equal({45D, 3D, 120D}, {byAttendance.Rate, byAttendance.Units, byAttendance.Total})
-            Assert.True(byAttendance.RMRCapped)
+            Dim calculate = Function()
+                                repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
+                                Return repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
+                            End Function
+            ' October's 22 weekdays at the RMR of 45 (the schedule says 50), less 5 a day.
+            Dim capped = calculate()
+            Assert.Equal({45D, 22D, 880D}, {capped.Rate, capped.Units, capped.Total})
+            Assert.True(capped.RMRCapped)
 
-            ' An RMR above the schedule's rate leaves the rate; four hours a day is part time (30, co-payment 3).
+            ' An RMR above the schedule's rate leaves the rate; four hours a day is part time (30, co-payment 3; no RMR).
             PaymentCase.Scalar($"UPDATE ""tlkpRegionalMarketRate"" SET ""Rate"" = 60 WHERE ""RateTypeID"" = 2 AND ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM ""tblProvider"" WHERE ""ProviderID"" = {c.Provider})")
-            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
-            Dim bySchedule = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
-            Assert.Equal({50D, 22D, 990D}, {bySchedule.Rate, bySchedule.Units, bySchedule.Total})
-            Assert.False(bySchedule.RMRCapped)
+            Dim uncapped = calculate()
+            Assert.Equal({50D, 22D, 990D}, {uncapped.Rate, uncapped.Units, uncapped.Total})
+            Assert.False(uncapped.RMRCapped)
             PaymentCase.Scalar($"UPDATE ""tblScheduleDetail"" SET ""Hours"" = 4 WHERE ""ScheduleID"" = {c.Schedule}")
-            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
-            Dim partTime = repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Single()
+            Dim partTime = calculate()
             Assert.Equal({2, 30D, 594D}, {CDec(partTime.CareTimeID), partTime.Rate, partTime.Total})
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub GarnishmentTakesItsShareUpToItsTotalAndPaysItsPayee()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        Dim payee = PaymentCase.Create()
+        ' 10 percent of the voucher (1,080) is 108, but only 50 is owed.
+        PaymentCase.Scalar($"INSERT INTO ""tblProviderGarnishment"" (""ProviderID"", ""GarnishmentType"", ""GarnishmentRate"", ""GarnishmentTotal"", ""StartDate"", ""StopDate"", ""PayTo"")
+            VALUES ({c.Provider}, 1, 10, 50, '2026-01-01', '2026-12-31', {payee.Provider})")
+        PaymentCase.Scalar("SELECT ""sinsAPLedger_ProviderGarnishment""(1)")
+        PaymentCase.Scalar("SELECT ""sinsAPLedger_ProviderGarnishment""(1)")
+        Dim garnished = $"SELECT sum(""Total"") FROM ""tblAPLedger"" WHERE ""ProviderGarnishmentID"" = (SELECT max(""ProviderGarnishmentID"") FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {c.Provider})"
+        Assert.Equal(-50D, CDec(PaymentCase.Scalar(garnished & $" AND ""ProviderID"" = {c.Provider} AND ""VoucherID"" = {c.Voucher}")))
+        Assert.Equal(50D, CDec(PaymentCase.Scalar(garnished & $" AND ""ProviderID"" = {payee.Provider} AND ""BatchID"" = {c.Batch}")))
     End Sub
 
     <Fact>
