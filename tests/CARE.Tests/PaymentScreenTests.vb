@@ -175,6 +175,21 @@ Public Class PaymentRuleTests
     End Sub
 
     <Fact>
+    Public Sub AMonthAboveTheMonthlyRMRLosesTheExcess()
+        Dim c = PaymentCase.Create()
+        Using db As New CAREEntities
+            Dim repository As New ProviderPaymentEntryRepository(db, "admin")
+            repository.Calculate(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, False)
+            Dim total = Function() repository.ReturnDetail(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#).Sum(Function(p) p.Total)
+            ' A warning (option 2) for the regular total changes nothing; calculating monthly (3) takes 880 down to 800.
+            Assert.False(repository.CompareTotalToRMR(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, 880D, 800D, 2, False))
+            Assert.Equal(880D, total())
+            repository.CompareTotalToRMR(CInt(c.Child), CInt(c.Provider), #10/1/2026#, #10/31/2026#, 880D, 800D, 3, True)
+            Assert.Equal(800D, total())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub GarnishmentTakesItsShareUpToItsTotalAndPaysItsPayee()
         Dim c = PaymentCase.Create()
         c.Queue()

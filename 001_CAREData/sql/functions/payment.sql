@@ -394,6 +394,49 @@ LANGUAGE sql STABLE AS $$
     FROM m
 $$;
 
+-- The child's needs that raise the RMR over the dates (tlnkChildSpecialNeed): special needs code 04 is exceptional
+-- needs, 05 severely handicapped, any other special needs.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_Child"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(bool_or(coalesce(n."SpecialNeedCode", '') NOT IN ('04', '05')), false), coalesce(bool_or(n."SpecialNeedCode" = '04'), false),
+           coalesce(bool_or(n."SpecialNeedCode" = '05'), false)
+    FROM "tlnkChildSpecialNeed" c JOIN "tlkpSpecialNeed" n ON n."SpecialNeedID" = c."SpecialNeedID"
+    WHERE c."ChildID" = "criChildID" AND coalesce(c."StartDate", "criStopDate") <= "criStopDate" AND coalesce(c."StopDate", "criStartDate") >= "criStartDate"
+$$;
+
+-- The share of evening and weekend hours in the child's schedules at the provider over the dates, in percent.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_TotalEveningWeekend"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("EveningWeekendPercent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(round(100 * sum(coalesce(d."WeeklyHours", d."Hours", 0)) FILTER (WHERE d."Evening" OR d."Weekend")
+                          / nullif(sum(coalesce(d."WeeklyHours", d."Hours", 0)), 0), 2), 0)
+    FROM "tblSchedule" s JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+      AND coalesce(s."StartDate", "criStopDate") <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
+$$;
+
+-- Payments calculated above the monthly RMR are marked, and a line takes the excess off.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_InsertMonthlyRMR"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criMonthlyRMR" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH r AS (SELECT t.* FROM "tblTimeSheetResult" t WHERE t."ChildID" = "criChildID" AND t."ProviderID" = "criProviderID"
+                   AND t."StartDate" <= "criStopDate" AND t."StopDate" >= "criStartDate" AND NOT t."InExcessOfMonthlyRMR"),
+    excess AS (SELECT r."UserID", sum(r."Total") - "criMonthlyRMR" AS amount, min(r."ResultID") AS first FROM r GROUP BY r."UserID"
+               HAVING sum(r."Total") > "criMonthlyRMR"),
+    u AS (UPDATE "tblTimeSheetResult" t SET "InExcessOfMonthlyRMR" = true FROM excess e
+          WHERE t."ResultID" IN (SELECT r."ResultID" FROM r WHERE r."UserID" = e."UserID") RETURNING 1)
+    INSERT INTO "tblTimeSheetResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate",
+        "StopDate", "Evening", "Weekend", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
+        "Breakfast", "Lunch", "Snack", "Dinner", "RMRCapped", "Notes")
+    SELECT t."UserID", t."FamilyID", t."ChildID", t."ProgramID", t."ScheduleID", t."ScheduleDetailID", t."ProviderID", "criStartDate", "criStopDate",
+           false, false, t."PaymentTypeID", t."RateTypeID", t."CareTimeID", -e.amount, 1, -e.amount, true, false, false, false, false, true,
+           'In excess of the monthly RMR ' || to_char("criMonthlyRMR", 'FM999999990.00')
+    FROM excess e JOIN "tblTimeSheetResult" t ON t."ResultID" = e.first
+    WHERE (SELECT count(*) FROM u) >= 0
+    RETURNING 1
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
