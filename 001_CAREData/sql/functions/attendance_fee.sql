@@ -406,3 +406,512 @@ LANGUAGE sql STABLE AS $$
       AND ("criStartDate" IS NULL OR t."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR t."StartDate" <= "criStopDate")
     ORDER BY t."TimeSheetID" DESC
 $$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Family fees. A family's fee is charged for each schedule detail of its children (schedules included in family
+-- fees), month by month: the rate comes from the family fee schedule (tsysFamilyFee) in force at the month's end for
+-- the family's size and income (its latest tblFamilyIncomeFeeHistory by then; none when that or the family waives
+-- the fee): the full-time fee for 6 or more scheduled hours a day, else the part-time fee, per scheduled day.
+-- Posted transactions are tblARLedger rows: fees (transaction type coded F) add to their invoice, receipts
+-- (tblCashReceiptResult, posted by spAR_InsertReceipt) and adjustments (code A) change it by their Total.
+------------------------------------------------------------------------------------------------------------------
+
+-- The transaction type with the given code.
+CREATE OR REPLACE FUNCTION "FamilyFee_TransactionType"(code text) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") = code ORDER BY 1 LIMIT 1
+$$;
+
+-- The families matching the fee screens' criteria (0 or NULL matches everything).
+CREATE OR REPLACE FUNCTION "FamilyFee_Matches"(f "tblFamily", "criFamilyID" integer, "criDivisionID" integer, "criSpecialistID" integer)
+RETURNS boolean
+LANGUAGE sql STABLE AS $$
+    SELECT (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+       AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs
+            WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+$$;
+
+-- The fees the schedules give over the days, one row per schedule detail and month.
+CREATE OR REPLACE FUNCTION "FamilyFee_Compute"("criFamilyID" integer, "criChildID" integer, "criDivisionID" integer,
+    "criProgramID" integer, "criProgramGroupID" integer, "criSpecialistID" integer, "criProviderID" integer,
+    "criStartDate" timestamp, "criStopDate" timestamp)
+RETURNS TABLE ("FamilyID" integer, "ChildID" integer, "ProgramID" integer, "ScheduleID" integer, "ScheduleDetailID" integer,
+    "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "PaymentTypeID" integer, "RateTypeID" integer,
+    "CareTimeID" integer, "Rate" numeric, "Units" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH det AS (
+        SELECT f."FamilyID", s."ChildID", sd."ProgramID", s."ScheduleID", sd."ScheduleDetailID", s."ProviderID",
+               sd."PaymentTypeID", sd."RateTypeID", "AttendanceEntry_DetailHours"(sd) AS hours, f."WaiveFee",
+               greatest("criStartDate", coalesce(s."StartDate", "criStartDate"))::date AS pstart,
+               least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date AS pstop
+        FROM "tblSchedule" s JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+        WHERE s."IncludeInFamilyFee" AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+          AND (coalesce("criChildID", 0) = 0 OR s."ChildID" = "criChildID")
+          AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+    ), mon AS (
+        SELECT det.*, greatest(pstart, m::date) AS mstart, least(pstop, (m + interval '1 month - 1 day')::date) AS mstop
+        FROM det, generate_series(date_trunc('month', pstart), date_trunc('month', pstop), interval '1 month') m
+        WHERE pstart <= pstop
+    ), fee AS (
+        SELECT mon.*,
+               (SELECT count(*) FROM generate_series(mon.mstart, mon.mstop, interval '1 day') g
+                WHERE EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = mon."ScheduleDetailID"
+                              AND dd."DayID" = extract(dow FROM g) + 1))::numeric AS units,
+               (SELECT CASE WHEN mon.hours >= 6 THEN ff."FTFee" ELSE ff."PTFee" END
+                FROM "tblFamilyIncomeFeeHistory" i
+                JOIN "tsysFamilyFee" ff ON ff."FamilySize" = i."Size" AND ff."FamilyIncome" <= coalesce(i."IncomeTotal", 0)
+                     AND ff."EffectiveDate" <= mon.mstop AND (ff."RateTypeID" IS NULL OR ff."RateTypeID" = mon."RateTypeID")
+                WHERE i."FamilyID" = mon."FamilyID" AND i."EffectiveDate" <= mon.mstop AND NOT i."WaiveFee" AND NOT mon."WaiveFee"
+                  AND i."EffectiveDate" = (SELECT max(j."EffectiveDate") FROM "tblFamilyIncomeFeeHistory" j
+                                           WHERE j."FamilyID" = mon."FamilyID" AND j."EffectiveDate" <= mon.mstop)
+                ORDER BY ff."EffectiveDate" DESC, ff."FamilyIncome" DESC, ff."RateTypeID" NULLS LAST LIMIT 1) AS rate
+        FROM mon
+    )
+    SELECT fee."FamilyID", fee."ChildID", fee."ProgramID", fee."ScheduleID", fee."ScheduleDetailID", fee."ProviderID",
+           fee.mstart::timestamp, fee.mstop::timestamp, fee."PaymentTypeID", coalesce(fee."RateTypeID", 0),
+           coalesce("AttendanceEntry_CareTime"(fee.hours), 0), fee.rate, fee.units, round(fee.rate * fee.units, 2)
+    FROM fee WHERE coalesce(fee.rate, 0) > 0 AND fee.units > 0
+    ORDER BY 1, 2, 7
+$$;
+
+-- Family fee calculations (the spCalc options that are the family fee part's): 3 fees for the fee entry screen
+-- (tblFamilyFeeResult), 4 adjustments of posted fees (tblFamilyFeeAdjustmentResult: the fee the schedules give now
+-- against the fee posted for the same child, program and days), 5 projections (tblFamilyFeeProjectionResult).
+-- Each replaces the user's earlier results for the criteria. Returns the rows written.
+CREATE OR REPLACE FUNCTION "spCalc_FamilyFee"("criOption" integer, "criFamilyID" integer, "criChildID" integer,
+    "criDivisionID" integer, "criProgramID" integer, "criProgramGroupID" integer, "criSpecialistID" integer,
+    "criProviderID" integer, "criStartDate" timestamp, "criStopDate" timestamp, "criUserID" integer,
+    "criPreviouslyBilled" integer) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    IF "criOption" = 3 THEN
+        PERFORM "sfrmFamilyFeeEntry_Clear"("criFamilyID", "criChildID", "criDivisionID", "criProgramID", "criSpecialistID",
+            "criStartDate", "criStopDate", "criUserID", "criProviderID");
+        INSERT INTO "tblFamilyFeeResult" ("FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID",
+            "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID")
+        SELECT c.*, "criUserID" FROM "FamilyFee_Compute"("criFamilyID", "criChildID", "criDivisionID", "criProgramID",
+            "criProgramGroupID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") c
+        -- criPreviouslyBilled 0: only what no posted fee covers yet; 1: only what one does; else all.
+        WHERE coalesce("criPreviouslyBilled", 2) NOT IN (0, 1) OR ("criPreviouslyBilled" = 1) = EXISTS (
+            SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = c."ChildID" AND l."ProgramID" IS NOT DISTINCT FROM c."ProgramID"
+            AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+            AND l."StartDate" <= c."StopDate" AND l."StopDate" >= c."StartDate");
+    ELSIF "criOption" = 4 THEN
+        PERFORM "sfrmFamilyFeeAdjustmentUtility_Clear"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate",
+            "criChildID", "criProgramID", "criProgramGroupID", "criSpecialistID", "criUserID", "criProviderID");
+        INSERT INTO "tblFamilyFeeAdjustmentResult" ("FamilyID", "ChildID", "ProgramID", "InvoiceID", "ScheduleID",
+            "ScheduleDetailID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate",
+            "Units", "Total", "RealProgramID", "RealPaymentTypeID", "RealRateTypeID", "RealCareTimeID", "RealRate",
+            "RealUnits", "RealTotal", "AdjustmentTotal", "UserID")
+        SELECT l."FamilyID", l."ChildID", l."ProgramID", l."InvoiceID", l."ScheduleID", c."ScheduleDetailID", l."ProviderID",
+               l."StartDate", l."StopDate", l."PaymentTypeID", l."RateTypeID", l."CareTimeID", l."Rate", l."Units", l."Total",
+               c."ProgramID", c."PaymentTypeID", c."RateTypeID", c."CareTimeID", coalesce(c."Rate", 0), coalesce(c."Units", 0),
+               coalesce(c."Total", 0), coalesce(c."Total", 0) - l."Total" - coalesce((
+                   SELECT sum(a."Total") FROM "tblARLedger" a WHERE a."InvoiceID" = l."InvoiceID" AND a."ChildID" = l."ChildID"
+                   AND a."ProgramID" IS NOT DISTINCT FROM l."ProgramID" AND NOT a."Void"
+                   AND a."TransactionTypeID" = "FamilyFee_TransactionType"('A')), 0),
+               "criUserID"
+        FROM "tblARLedger" l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+        LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFee_Compute"(l."FamilyID", l."ChildID", NULL, l."ProgramID", NULL, NULL,
+                           l."ProviderID", l."StartDate", l."StopDate") x LIMIT 1) c ON true
+        WHERE NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+          AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+          AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID")
+          AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+          AND l."StartDate" <= "criStopDate" AND l."StopDate" >= "criStartDate";
+        DELETE FROM "tblFamilyFeeAdjustmentResult" WHERE "UserID" = "criUserID" AND "AdjustmentTotal" = 0;
+    ELSIF "criOption" = 5 THEN
+        DELETE FROM "tblFamilyFeeProjectionResult" WHERE "UserID" IS NOT DISTINCT FROM "criUserID"
+            AND (coalesce("criFamilyID", 0) = 0 OR "FamilyID" = "criFamilyID");
+        INSERT INTO "tblFamilyFeeProjectionResult" ("FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID",
+            "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID")
+        SELECT c.*, "criUserID" FROM "FamilyFee_Compute"("criFamilyID", "criChildID", "criDivisionID", "criProgramID",
+            "criProgramGroupID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") c;
+    ELSE
+        RETURN 0;
+    END IF;
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- spCalc as the family fee screens call it (same parameters as the provider payment part's, which computes option 1
+-- there): options 3 to 5 are spCalc_FamilyFee's.
+CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
+    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
+    "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    SELECT CASE WHEN "criOption" IN (3, 4, 5) THEN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID",
+        "criProgramID", "criProgramGroupID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID",
+        "criPreviouslyBilled") ELSE 0 END
+$$;
+
+-- Fee entry (tblFamilyFeeResult): clear, list by family, duplicate check, division check, submit to the queue.
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeEntry_Clear"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH gone AS (
+        DELETE FROM "tblFamilyFeeResult" r USING "tblFamily" f
+        WHERE f."FamilyID" = r."FamilyID" AND r."UserID" IS NOT DISTINCT FROM "criUserID"
+          AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+          AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
+          AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+          AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+          AND ("criStartDate" IS NULL OR r."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."StartDate" <= "criStopDate")
+        RETURNING 1)
+    SELECT count(*)::integer FROM gone
+$$;
+
+-- Per family, the total of the rows a table holds for the criteria (the fee entry, queue and adjustment summaries).
+CREATE OR REPLACE FUNCTION "FamilyFee_Summary"(totals jsonb, "criDivisionID" integer, "criSpecialistID" integer)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "DivisionID" integer, "Division" text,
+    "SpecialistID" integer, "FirstName" text, "LastName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."DivisionID", d."Division"::text, sp."SpecialistID",
+           sp."FirstName"::text, sp."LastName"::text, (t.value)::numeric
+    FROM jsonb_each_text(totals) t JOIN "tblFamily" f ON f."FamilyID" = t.key::integer
+    LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+    LEFT JOIN LATERAL (SELECT s."SpecialistID", s."FirstName", s."LastName" FROM "tlnkFamilySpecialist" fs
+                       JOIN "tlkpSpecialist" s ON s."SpecialistID" = fs."SpecialistID" WHERE fs."FamilyID" = f."FamilyID"
+                       ORDER BY fs."PrimarySpecialist" DESC, fs."FamilySpecialistID" DESC LIMIT 1) sp ON true
+    WHERE "FamilyFee_Matches"(f, NULL, "criDivisionID", "criSpecialistID")
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName"
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyFeeEntry_FamilyList"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDvisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criPreviouslyBilled" integer DEFAULT NULL, "criDebug" boolean DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "DivisionID" integer, "Division" text,
+    "SpecialistID" integer, "FirstName" text, "LastName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "FamilyFee_Summary"((SELECT coalesce(jsonb_object_agg(x.fam, x.total), '{}') FROM (
+        SELECT r."FamilyID" AS fam, sum(r."Total") AS total FROM "tblFamilyFeeResult" r
+        WHERE (coalesce("criFamilyID", 0) = 0 OR r."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
+          AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID") AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+          AND ("criStartDate" IS NULL OR r."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."StartDate" <= "criStopDate")
+        GROUP BY r."FamilyID") x), "criDvisionID", "criSpecialistID")
+$$;
+
+-- The number of calculated fee rows of the user that a fee already queued or posted covers (same child, program and
+-- overlapping days).
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeEntry_DuplicateSubmission"("criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT NULL)
+RETURNS TABLE ("Duplicates" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblFamilyFeeResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    WHERE r."UserID" IS NOT DISTINCT FROM "criUserID" AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+      AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+      AND r."StopDate" >= "criStartDate" AND r."StartDate" <= "criStopDate"
+      AND (EXISTS (SELECT 1 FROM "tblFamilyFeeQueue" q WHERE q."ChildID" = r."ChildID" AND q."ProgramID" IS NOT DISTINCT FROM r."ProgramID"
+                   AND q."StartDate" <= r."StopDate" AND q."StopDate" >= r."StartDate")
+        OR EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = r."ChildID" AND l."ProgramID" IS NOT DISTINCT FROM r."ProgramID"
+                   AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+                   AND l."StartDate" <= r."StopDate" AND l."StopDate" >= r."StartDate"))
+$$;
+
+-- 1 when every family concerned is in a division linked to the user.
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeEntry_ValidateDivision"("criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT NULL,
+    "criScheduleOrFee" text DEFAULT NULL, "criAction" text DEFAULT NULL) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN EXISTS (
+        SELECT 1 FROM "tblFamily" f
+        WHERE "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+          AND (coalesce("criChildID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblChild" c WHERE c."ChildID" = "criChildID" AND c."FamilyID" = f."FamilyID"))
+          AND NOT EXISTS (SELECT 1 FROM "tlnkUserDivision" ud WHERE ud."UserID" = "criUserID" AND ud."DivisionID" = f."DivisionID"))
+    THEN 0 ELSE 1 END
+$$;
+
+-- Submits the user's calculated fees for the criteria to the fee queue.
+CREATE OR REPLACE FUNCTION "spAR_InsertFee"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH moved AS (
+        DELETE FROM "tblFamilyFeeResult" r USING "tblFamily" f
+        WHERE f."FamilyID" = r."FamilyID" AND r."UserID" IS NOT DISTINCT FROM "criUserID"
+          AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+          AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+          AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+          AND ("criStartDate" IS NULL OR r."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."StartDate" <= "criStopDate")
+        RETURNING r.*), queued AS (
+        INSERT INTO "tblFamilyFeeQueue" ("UserID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+            "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "QueueSubmissionDate")
+        SELECT coalesce("criUserID", 0), m."FamilyID", m."ChildID", coalesce(m."ProgramID", 0), m."ProviderID", m."StartDate", m."StopDate",
+               m."PaymentTypeID", m."RateTypeID", m."CareTimeID", m."Rate", m."Units", m."Total", localtimestamp FROM moved m
+        RETURNING 1)
+    SELECT count(*)::integer FROM queued
+$$;
+
+-- Fee queue (tblFamilyFeeQueue): list by family, delete the filtered set, post it to the ledger as invoices.
+CREATE OR REPLACE FUNCTION "FamilyFee_QueueRows"("criFamilyID" integer, "criChildID" integer, "criDivisionID" integer,
+    "criProgramID" integer, "criSpecialistID" integer, "criProviderID" integer, "criStartDate" timestamp, "criStopDate" timestamp)
+RETURNS SETOF "tblFamilyFeeQueue"
+LANGUAGE sql STABLE AS $$
+    SELECT q.* FROM "tblFamilyFeeQueue" q JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    WHERE "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+      AND (coalesce("criChildID", 0) = 0 OR q."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR q."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR q."ProviderID" = "criProviderID")
+      AND ("criStartDate" IS NULL OR q."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR q."StartDate" <= "criStopDate")
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyFeeQueue_FamilyList"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDvisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "DivisionID" integer, "Division" text,
+    "SpecialistID" integer, "FirstName" text, "LastName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "FamilyFee_Summary"((SELECT coalesce(jsonb_object_agg(x.fam, x.total), '{}') FROM (
+        SELECT q."FamilyID" AS fam, sum(q."Total") AS total FROM "FamilyFee_QueueRows"("criFamilyID", "criChildID", "criDvisionID",
+            "criProgramID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") q GROUP BY q."FamilyID") x), NULL, NULL)
+$$;
+
+CREATE OR REPLACE FUNCTION "sdelFamilyFeeQueue"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH gone AS (DELETE FROM "tblFamilyFeeQueue" q WHERE q."QueueID" IN (SELECT x."QueueID" FROM "FamilyFee_QueueRows"("criFamilyID",
+        "criChildID", "criDivisionID", "criProgramID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") x) RETURNING 1)
+    SELECT count(*)::integer FROM gone
+$$;
+
+-- Posts the filtered queue: one new invoice (InvoiceID counter) per family, dated criInvoiceDate, in one batch.
+CREATE OR REPLACE FUNCTION "spAR_InsertLedger"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    fam integer;
+    inv integer;
+    batch integer := (SELECT "ID" FROM "spGetNextID"('BatchID'));
+    n integer := 0;
+BEGIN
+    FOR fam IN SELECT DISTINCT q."FamilyID" FROM "FamilyFee_QueueRows"("criFamilyID", "criChildID", "criDivisionID", "criProgramID",
+                   "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") q LOOP
+        inv := (SELECT "ID" FROM "spGetNextID"('InvoiceID'));
+        WITH moved AS (
+            DELETE FROM "tblFamilyFeeQueue" q WHERE q."QueueID" IN (SELECT x."QueueID" FROM "FamilyFee_QueueRows"(fam, "criChildID",
+                NULL, "criProgramID", NULL, "criProviderID", "criStartDate", "criStopDate") x) RETURNING q.*)
+        INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
+            "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "PostingTotal",
+            "TransactionTypeID", "Description", "Amount", "UserID", "Void", "QueueSubmissionDate")
+        SELECT localtimestamp, batch, inv, coalesce("criInvoiceDate", localtimestamp::date), m."FamilyID", m."ChildID", m."ProgramID",
+               (SELECT s."ScheduleID" FROM "tblSchedule" s WHERE s."ChildID" = m."ChildID" AND s."ProviderID" = m."ProviderID"
+                AND coalesce(s."StartDate", m."StartDate") <= m."StopDate" AND coalesce(s."StopDate", m."StopDate") >= m."StartDate" LIMIT 1),
+               m."ProviderID", m."StartDate", m."StopDate", m."PaymentTypeID", m."RateTypeID", m."CareTimeID", m."Rate", m."Units",
+               m."Total", m."Total", coalesce("FamilyFee_TransactionType"('F'), 0), 'Family fee', m."Total",
+               coalesce("criUserID", nullif(current_setting('care.user_id', true), '')::integer, m."UserID"), false, m."QueueSubmissionDate"
+        FROM moved m;
+        n := n + 1;
+    END LOOP;
+    RETURN n;
+END
+$$;
+
+-- The divisions of the families whose queued fees the criteria select (the queue's post checks the user's rights on
+-- each).
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeQueue_DivisionList"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "FamilyFee_QueueRows"("criFamilyID", "criChildID", "criDivisionID", "criProgramID",
+        "criSpecialistID", "criProviderID", "criStartDate", "criStopDate") q JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Cash receipts. A receipt (family, reference number) is entered as working rows of tblCashReceiptResult, one per
+-- invoice line (invoice, program, provider) it is applied to; spAR_InsertReceipt posts them to the ledger.
+------------------------------------------------------------------------------------------------------------------
+
+-- The family's invoice lines with their posted balance and what unposted receipts apply to them.
+CREATE OR REPLACE FUNCTION "CashReceiptEntry_InvoiceList"("criFamilyID" integer DEFAULT NULL,
+    "criReferenceNumber" text DEFAULT NULL, "criZeroBalance" boolean DEFAULT NULL, "criDebug" boolean DEFAULT NULL)
+RETURNS TABLE ("CashReceiptID" integer, "InvoiceID" integer, "ProviderID" integer, "ProgramID" integer, "Description" text,
+    "InvoiceDate" timestamp, "BeginningBalance" numeric, "UnpostedTransactionAmount" numeric, "AppliedAmount" numeric,
+    "AppliedToInvoice" boolean)
+LANGUAGE sql STABLE AS $$
+    WITH inv AS (
+        SELECT l."InvoiceID", l."ProviderID", l."ProgramID", min(l."InvoiceDate") AS idate, sum(l."Total") AS balance,
+               string_agg(DISTINCT l."Description", ', ') AS descr
+        FROM "tblARLedger" l WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void"
+        GROUP BY l."InvoiceID", l."ProviderID", l."ProgramID"
+    )
+    SELECT (SELECT min(r."CashReceiptID") FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID" AND r."ReferenceNo" = "criReferenceNumber"
+                AND r."InvoiceID" = inv."InvoiceID" AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"),
+           inv."InvoiceID", inv."ProviderID", inv."ProgramID", inv.descr, inv.idate, inv.balance, coalesce(o.amount, 0), coalesce(a.amount, 0),
+           a.amount IS NOT NULL
+    FROM inv
+    LEFT JOIN LATERAL (SELECT sum(r."AppliedAmount") AS amount FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID"
+                       AND r."ReferenceNo" IS DISTINCT FROM "criReferenceNumber" AND r."InvoiceID" = inv."InvoiceID"
+                       AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID") o ON true
+    LEFT JOIN LATERAL (SELECT sum(r."AppliedAmount") AS amount FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID"
+                       AND r."ReferenceNo" = "criReferenceNumber" AND r."InvoiceID" = inv."InvoiceID"
+                       AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"
+                       HAVING count(*) > 0) a ON true
+    WHERE coalesce("criZeroBalance", false) OR inv.balance <> 0 OR a.amount IS NOT NULL
+    ORDER BY inv.idate, inv."InvoiceID", inv."ProgramID"
+$$;
+
+-- Applies a receipt. With an invoice: the amount to apply (else what remains of the receipt, at most the line's
+-- open balance) goes to that invoice line, replacing what this receipt applied there. Without: the receipt's rows are
+-- replaced by its amount spread over the open invoice lines, oldest first.
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_AutoApply_NET"("criFamilyID" integer DEFAULT NULL,
+    "criTransactionDate" timestamp DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL, "criPaymentMethodID" integer DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criTransactionAmount" numeric DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criAmountToApply" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    line record;
+    left_ numeric;
+    amt numeric;
+    n integer := 0;
+BEGIN
+    IF "criInvoiceID" IS NULL THEN
+        DELETE FROM "tblCashReceiptResult" WHERE "FamilyID" = "criFamilyID" AND "ReferenceNo" = "criReferenceNo";
+    ELSE
+        DELETE FROM "tblCashReceiptResult" WHERE "FamilyID" = "criFamilyID" AND "ReferenceNo" = "criReferenceNo"
+            AND "InvoiceID" = "criInvoiceID" AND ("criProgramID" IS NULL OR "ProgramID" = "criProgramID")
+            AND ("criProviderID" IS NULL OR "ProviderID" IS NOT DISTINCT FROM "criProviderID");
+    END IF;
+    left_ := coalesce("criTransactionAmount", 0) - coalesce((SELECT sum("AppliedAmount") FROM "tblCashReceiptResult"
+             WHERE "FamilyID" = "criFamilyID" AND "ReferenceNo" = "criReferenceNo"), 0);
+    FOR line IN
+        SELECT i.* FROM "CashReceiptEntry_InvoiceList"("criFamilyID", "criReferenceNo", false, false) i
+        WHERE ("criInvoiceID" IS NULL OR i."InvoiceID" = "criInvoiceID") AND ("criProgramID" IS NULL OR i."ProgramID" = "criProgramID")
+          AND ("criProviderID" IS NULL OR i."ProviderID" IS NOT DISTINCT FROM "criProviderID")
+    LOOP
+        amt := CASE WHEN "criInvoiceID" IS NOT NULL AND "criAmountToApply" IS NOT NULL THEN "criAmountToApply"
+                    ELSE least(left_, line."BeginningBalance" - line."UnpostedTransactionAmount") END;
+        CONTINUE WHEN amt IS NULL OR amt <= 0;
+        INSERT INTO "tblCashReceiptResult" ("InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
+            "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
+        VALUES (line."InvoiceID", "criFamilyID", coalesce(line."ProgramID", 0), line."ProviderID", "criTransactionDate", "criTransactionTypeID",
+            "criPaymentMethodID", "criReferenceNo", (SELECT t."TransactionType" FROM "tlkpTransactionType" t WHERE t."TransactionTypeID" = "criTransactionTypeID")
+            || ' ' || coalesce("criReferenceNo", ''), coalesce("criTransactionAmount", 0), amt, "criUserID", localtimestamp);
+        left_ := left_ - amt;
+        n := n + 1;
+        EXIT WHEN left_ <= 0 AND "criInvoiceID" IS NULL;
+    END LOOP;
+    RETURN n;
+END
+$$;
+
+-- What of the receipt's amount is not applied yet.
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_TransactionAmountRemaining"("criFamilyID" integer DEFAULT NULL,
+    "criReferenceNumber" text DEFAULT NULL, "criTransactionAmount" numeric DEFAULT NULL)
+RETURNS TABLE ("AmountRemaining" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce("criTransactionAmount", 0) - coalesce(sum(r."AppliedAmount"), 0) FROM "tblCashReceiptResult" r
+    WHERE r."FamilyID" = "criFamilyID" AND r."ReferenceNo" = "criReferenceNumber"
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_RemoveEntry"("criFamilyID" integer DEFAULT NULL,
+    "criReferenceNumber" text DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH gone AS (DELETE FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID" AND r."ReferenceNo" = "criReferenceNumber"
+        AND ("criInvoiceID" IS NULL OR r."InvoiceID" = "criInvoiceID") AND ("criProgramID" IS NULL OR r."ProgramID" = "criProgramID")
+        AND ("criProviderID" IS NULL OR r."ProviderID" IS NOT DISTINCT FROM "criProviderID") RETURNING 1)
+    SELECT count(*)::integer FROM gone
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_ClearExistingTransaction"("criFamilyID" integer DEFAULT NULL,
+    "criReferenceNumber" text DEFAULT NULL, "criPaymentAmount" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$ SELECT "sfrmCashReceiptEntry_RemoveEntry"("criFamilyID", "criReferenceNumber") $$;
+
+-- A line of the receipt entered by hand (a new invoice line, with its own description).
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_SaveDetail"("criFamilyID" integer DEFAULT NULL,
+    "criTransactionDate" timestamp DEFAULT NULL, "criTransactionTypeID" integer DEFAULT NULL, "criPaymentMethodID" integer DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criTransactionAmount" numeric DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criDescription" text DEFAULT NULL, "criAppliedAmount" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tblCashReceiptResult" ("InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
+        "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
+    VALUES ("criInvoiceID", "criFamilyID", coalesce("criProgramID", 0), "criProviderID", "criTransactionDate", "criTransactionTypeID",
+        "criPaymentMethodID", "criReferenceNo", "criDescription", coalesce("criTransactionAmount", 0), coalesce("criAppliedAmount", 0),
+        "criUserID", localtimestamp)
+    RETURNING 1
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_NextInvoiceID"("criFamilyID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$ SELECT "ID" FROM "spGetNextID"('InvoiceID') $$;
+
+-- The child last billed and the family's posted balance.
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_FooterData"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "Balance" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT c."FirstName" || ' ' || c."LastName" FROM "tblARLedger" l JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+            WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void" ORDER BY l."InvoiceDate" DESC, l."LedgerID" DESC LIMIT 1),
+           coalesce((SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void"), 0)
+$$;
+
+CREATE OR REPLACE FUNCTION "supdCashReceiptResult"("criFamilyID" integer DEFAULT NULL, "criReferenceNo" text DEFAULT NULL,
+    "criTransactionDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH changed AS (UPDATE "tblCashReceiptResult" SET "TransactionDate" = "criTransactionDate"
+        WHERE "FamilyID" = "criFamilyID" AND "ReferenceNo" = "criReferenceNo" RETURNING 1)
+    SELECT count(*)::integer FROM changed
+$$;
+
+-- 1 when the user (every user for 0) has a receipt whose amount is not wholly applied, else 0.
+CREATE OR REPLACE FUNCTION "CashReceiptEntry_IncompleteTransactions"("criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("Incomplete" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID"
+        GROUP BY r."FamilyID", r."ReferenceNo" HAVING max(r."PaymentAmount") <> sum(r."AppliedAmount")) THEN 1 ELSE 0 END
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_PostDivisionList"("criDivisionID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "tblCashReceiptResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    WHERE (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+$$;
+
+-- Posts the user's receipts (every user's for 0) of the division to the ledger: each applied line lowers its
+-- invoice by the amount applied; the working rows go.
+CREATE OR REPLACE FUNCTION "spAR_InsertReceipt"("criDivisionID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH moved AS (
+        DELETE FROM "tblCashReceiptResult" r USING "tblFamily" f
+        WHERE f."FamilyID" = r."FamilyID" AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+        RETURNING r.*), batch AS (SELECT "ID" FROM "spGetNextID"('BatchID')), posted AS (
+        INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ProgramID", "ProviderID", "Total",
+            "PostingTotal", "TransactionTypeID", "PaymentMethodID", "ReferenceNo", "Description", "Amount", "UserID", "Void",
+            "QueueSubmissionDate", "PortalPayment")
+        SELECT localtimestamp, batch."ID", m."InvoiceID", m."TransactionDate", m."FamilyID", nullif(m."ProgramID", 0), m."ProviderID",
+               -m."AppliedAmount", -m."AppliedAmount", m."TransactionTypeID", m."PaymentMethodID", m."ReferenceNo", m."Description",
+               m."PaymentAmount", m."UserID", false, m."QueueSubmissionDate", m."PortalPayment"
+        FROM moved m, batch WHERE m."AppliedAmount" <> 0 RETURNING 1)
+    SELECT count(*)::integer FROM posted
+$$;

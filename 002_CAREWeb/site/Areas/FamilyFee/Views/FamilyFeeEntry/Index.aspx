@@ -1,0 +1,10 @@
+<%@ Page Title="Family Fee Entry" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Family Fee Entry</h2>
+    <% ViewData("Criteria") = "<label>Previously billed <select name=""PreviouslyBilled""><option value=""2"">Both</option><option value=""0"">Not billed</option><option value=""1"">Billed</option></select></label>" %>
+    <% Html.RenderPartial("_Criteria") %>
+    <p><button type="button" onclick="act('Calculate')">Calculate</button> <button type="button" onclick="show('ShowDetail')">Show</button>
+       <button type="button" onclick="act('CheckDuplicate')">Check duplicates</button> <button type="button" onclick="act('Submit')">Submit to queue</button>
+       <button type="button" onclick="act('Clear')">Clear</button>
+       <% If ViewData("FFQueueRights") IsNot Nothing AndAlso ViewData("FFQueueRights").CanView Then %><%= Html.ActionLink("Fee queue", "Index", "FamilyFeeQueue")%><% End If %></p>
+</asp:Content>
