@@ -354,8 +354,9 @@ Public Class CashReceiptEntryRepository
         If SecurityValidations.HasViewRights(CannotEditMessage) Then
             Dim invoices As List(Of CashReceiptEntry_InvoiceList) = Entities.CashReceiptEntry_InvoiceList(familyID, referenceNumber, zeroBalance, False).ToList
             For i = 0 To invoices.Count - 1
-                Dim program = (Entities.Programs.FirstOrDefault(Function(e) e.ID = invoices(i).ProgramID))
-                Dim provider = (Entities.Providers.FirstOrDefault(Function(e) e.ID = invoices(i).ProviderID))
+                Dim invoice = invoices(i)
+                Dim program = (Entities.Programs.FirstOrDefault(Function(e) e.ID = invoice.ProgramID))
+                Dim provider = (Entities.Providers.FirstOrDefault(Function(e) e.ID = invoice.ProviderID))
                 invoices(i).ProgramName = If(program IsNot Nothing, program.Name, "")
                 invoices(i).ProviderName = If(provider IsNot Nothing, provider.Name, "")
                 invoices(i).CashReceiptID = If(invoices(i).CashReceiptID = 0, invoices(i).CashReceiptID, -(i + 1))

@@ -71,13 +71,13 @@ Public Class FamilyFeeAdjustmentRepository
         If Not SecurityValidations.HasViewRights(CannotViewMessage, 0) Then Throw New ModelValidationException(SecurityValidations.ErrorSummary)
 
         ' Related rows are loaded eagerly in the same query, so callers can read Family, Division,
-        ' Child, RateType, CareTime and Program without another round trip.
+        ' Child and the billed RateType, CareTime and Program without another round trip.
         Dim ffa As IQueryable(Of FamilyFeeAdjustmentItem) = DirectCast(Entities.FamilyFeeAdjustmentItems, ObjectQuery(Of FamilyFeeAdjustmentItem)).Include("Family").
                                                                              Include("Family.Division").
                                                                              Include("Child").
-                                                                             Include("RateType").
-                                                                             Include("CareTime").
-                                                                             Include("Program")
+                                                                             Include("RateTypeBilled").
+                                                                             Include("CareTimeBilled").
+                                                                             Include("ProgramBilled")
 
         If familyID.HasValue Then ffa = ffa.Where(Function(f) f.FamilyID = familyID)
 
@@ -97,9 +97,9 @@ Public Class FamilyFeeAdjustmentRepository
         Dim ffa As IQueryable(Of FamilyFeeAdjustmentItem) = DirectCast(Entities.FamilyFeeAdjustmentItems, ObjectQuery(Of FamilyFeeAdjustmentItem)).Include("Family").
                                                                              Include("Family.Division").
                                                                              Include("Child").
-                                                                             Include("RateType").
-                                                                             Include("CareTime").
-                                                                             Include("Program")
+                                                                             Include("RateTypeBilled").
+                                                                             Include("CareTimeBilled").
+                                                                             Include("ProgramBilled")
 
         If familyID.HasValue Then ffa = ffa.Where(Function(f) f.FamilyID = familyID)
         If childID.HasValue Then ffa = ffa.Where(Function(c) c.ChildID = childID)
@@ -156,9 +156,9 @@ Public Class FamilyFeeAdjustmentRepository
         If id = 0 Then Return (New FamilyFeeAdjustmentItem)
 
         Return (From s In DirectCast(Entities.FamilyFeeAdjustmentItems, ObjectQuery(Of FamilyFeeAdjustmentItem)).Include("Child").
-                                                                                    Include("RateType").
-                                                                                    Include("CareTime").
-                                                                                    Include("Program") Where s.ID = id).FirstOrDefault
+                                                                                    Include("RateTypeBilled").
+                                                                                    Include("CareTimeBilled").
+                                                                                    Include("ProgramBilled") Where s.ID = id).FirstOrDefault
     End Function
 
     Public Function Calculate(divisionID As Integer,

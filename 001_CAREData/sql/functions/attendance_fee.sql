@@ -4,6 +4,9 @@
 -- tblAttendanceHistory/tblAttendanceHistoryDetail. A schedule (tblSchedule) covers a child at a provider between its
 -- dates; its details (tblScheduleDetail) are enrolled on the week days in tlnkScheduleDetailDay (DayID 1 = Sunday).
 
+-- Some bodies call functions of files loaded after this one (core.sql's spGetNextID): they are checked when run.
+SET check_function_bodies = false;
+
 -- The hours of a schedule detail: its Hours, else the span from StartTime to StopTime.
 CREATE OR REPLACE FUNCTION "AttendanceEntry_DetailHours"(d "tblScheduleDetail") RETURNS numeric
 LANGUAGE sql IMMUTABLE AS $$
@@ -913,5 +916,96 @@ LANGUAGE sql AS $$
                -m."AppliedAmount", -m."AppliedAmount", m."TransactionTypeID", m."PaymentMethodID", m."ReferenceNo", m."Description",
                m."PaymentAmount", m."UserID", false, m."QueueSubmissionDate", m."PortalPayment"
         FROM moved m, batch WHERE m."AppliedAmount" <> 0 RETURNING 1)
+    SELECT count(*)::integer FROM posted
+$$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Family fee adjustments (tblFamilyFeeAdjustmentResult, calculated by spCalc option 4): list, clear, post.
+------------------------------------------------------------------------------------------------------------------
+CREATE OR REPLACE FUNCTION "FamilyFee_AdjustmentRows"("criDivisionID" integer, "criFamilyID" integer, "criStartDate" timestamp,
+    "criStopDate" timestamp, "criChildID" integer, "criProgramID" integer, "criProgramGroupID" integer, "criSpecialistID" integer,
+    "criUserID" integer, "criProviderID" integer)
+RETURNS SETOF "tblFamilyFeeAdjustmentResult"
+LANGUAGE sql STABLE AS $$
+    SELECT a.* FROM "tblFamilyFeeAdjustmentResult" a JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = a."ProgramID"
+    WHERE ("criUserID" IS NULL OR a."UserID" = "criUserID") AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+      AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+      AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+      AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND ("criStartDate" IS NULL OR a."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR a."StartDate" <= "criStopDate")
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeAdjustmentUtility_Clear"("criDivisionID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criVariable" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH gone AS (DELETE FROM "tblFamilyFeeAdjustmentResult" a WHERE a."ResultID" IN (SELECT x."ResultID" FROM "FamilyFee_AdjustmentRows"(
+        "criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramID", "criProgramGroupID",
+        "criSpecialistID", "criUserID", "criProviderID") x) RETURNING 1)
+    SELECT count(*)::integer FROM gone
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyFeeAdjustment_FamilyList"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criDvisionID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "DivisionID" integer, "Division" text,
+    "SpecialistID" integer, "FirstName" text, "LastName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "FamilyFee_Summary"((SELECT coalesce(jsonb_object_agg(x.fam, x.total), '{}') FROM (
+        SELECT a."FamilyID" AS fam, sum(a."AdjustmentTotal") AS total FROM "FamilyFee_AdjustmentRows"("criDvisionID", "criFamilyID",
+            "criStartDate", "criStopDate", "criChildID", "criProgramID", "criProgramGroupID", "criSpecialistID", NULL, "criProviderID") a
+        GROUP BY a."FamilyID") x), NULL, NULL)
+$$;
+
+-- Written here because the adjustment list needs it: the user's adjustment lines with their names.
+CREATE OR REPLACE FUNCTION "FamilyFeeAdjustmentDetailList"("criDivisionID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criVariable" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("ResultID" integer, "Division" text, "FamilyID" integer, "FamilyName" text, "StartDate" timestamp,
+    "StopDate" timestamp, "ChildID" integer, "ChildName" text, "ProgramID" integer, "SpecialistID" integer,
+    "PaymentTypeID" integer, "PaymentType" text, "RateTypeID" integer, "RateType" text, "CareTimeID" integer, "CareTime" text,
+    "Units" numeric, "Rate" numeric, "Total" numeric, "ProviderID" integer, "InvoiceID" integer, "RealProgramID" integer,
+    "RealCareTimeID" integer, "RealCareTime" text, "RealUnits" numeric, "RealRate" numeric, "RealTotal" numeric,
+    "AdjustmentTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT a."ResultID", d."Division"::text, a."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", a."StartDate",
+           a."StopDate", a."ChildID", c."FirstName" || ' ' || c."LastName", a."ProgramID",
+           (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = a."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           a."PaymentTypeID", pt."PaymentType", a."RateTypeID", rt."RateType", a."CareTimeID", ct."CareTime", a."Units", a."Rate",
+           a."Total", a."ProviderID", a."InvoiceID", a."RealProgramID", a."RealCareTimeID", rct."CareTime", a."RealUnits",
+           a."RealRate", a."RealTotal", a."AdjustmentTotal"
+    FROM "FamilyFee_AdjustmentRows"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramID",
+        "criProgramGroupID", "criSpecialistID", "criUserID", "criProviderID") a
+    JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID" JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID" LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = a."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = a."RateTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = a."CareTimeID"
+    LEFT JOIN "tlkpCareTime" rct ON rct."CareTimeID" = a."RealCareTimeID"
+    ORDER BY 4, a."StartDate"
+$$;
+
+-- Written here because the adjustment post needs it: the user's adjustment lines become adjustments (type A) on
+-- the invoices they correct, dated criTransactionDate.
+CREATE OR REPLACE FUNCTION "spAR_InsertAdjustment"("criDivisionID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criVariable" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criTransactionDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH moved AS (
+        DELETE FROM "tblFamilyFeeAdjustmentResult" a WHERE a."ResultID" IN (SELECT x."ResultID" FROM "FamilyFee_AdjustmentRows"(
+            "criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramID", "criProgramGroupID",
+            "criSpecialistID", "criUserID", "criProviderID") x) RETURNING a.*), batch AS (SELECT "ID" FROM "spGetNextID"('BatchID')), posted AS (
+        INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
+            "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "PostingTotal",
+            "TransactionTypeID", "Description", "Amount", "UserID", "Void")
+        SELECT localtimestamp, batch."ID", m."InvoiceID", coalesce("criTransactionDate", localtimestamp::date), m."FamilyID", m."ChildID",
+               m."ProgramID", m."ScheduleID", m."ProviderID", m."StartDate", m."StopDate", m."RealPaymentTypeID", m."RealRateTypeID",
+               m."RealCareTimeID", m."RealRate", m."RealUnits", m."AdjustmentTotal", m."AdjustmentTotal",
+               coalesce("FamilyFee_TransactionType"('A'), 0), 'Family fee adjustment', m."AdjustmentTotal", coalesce(m."UserID", "criUserID", 0), false
+        FROM moved m, batch RETURNING 1)
     SELECT count(*)::integer FROM posted
 $$;
