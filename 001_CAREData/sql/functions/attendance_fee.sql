@@ -1009,3 +1009,114 @@ LANGUAGE sql AS $$
         FROM moved m, batch RETURNING 1)
     SELECT count(*)::integer FROM posted
 $$;
+
+------------------------------------------------------------------------------------------------------------------
+-- Fee history: posted transactions (tblARLedger; criDataSource 2 the archive tarcARLedger), summed per invoice,
+-- date and transaction type; voiding marks them Void, which leaves them out of every balance.
+------------------------------------------------------------------------------------------------------------------
+CREATE OR REPLACE FUNCTION "FamilyFee_Ledger"("criDataSource" integer)
+RETURNS TABLE ("LedgerID" integer, "LedgerDate" timestamp, "InvoiceID" integer, "InvoiceDate" timestamp, "FamilyID" integer,
+    "ChildID" integer, "ProgramID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "PaymentTypeID" integer,
+    "RateTypeID" integer, "CareTimeID" integer, "Rate" numeric, "Units" numeric, "Total" numeric, "TransactionTypeID" integer,
+    "ReferenceNo" text, "Description" text, "Void" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT "LedgerID", "LedgerDate", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+           "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "TransactionTypeID", "ReferenceNo", "Description", "Void"
+    FROM "tblARLedger" WHERE coalesce("criDataSource", 1) <> 2
+    UNION ALL
+    SELECT "LedgerID", "LedgerDate", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+           "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "TransactionTypeID", "ReferenceNo", "Description", "Void"
+    FROM "tarcARLedger" WHERE "criDataSource" = 2
+$$;
+
+-- Written here because fee history needs it. criVoid: 0 transactions not voided, 1 voided, else both;
+-- criBalanceType 1: only invoices with a balance, 2: only paid ones. Balance is what the row adds to its invoice's
+-- balance (nothing when void), PPBalance the invoice's balance.
+CREATE OR REPLACE FUNCTION "FamilyFeeHistorySummary"("criDivisionID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criInvoiceID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDataSource" integer DEFAULT NULL, "criBalanceType" integer DEFAULT NULL, "criAgencyID" integer DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT NULL, "criFamilyTerminatedStatus" integer DEFAULT NULL, "criBlank" boolean DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criLimitToProgram" boolean DEFAULT NULL, "criReferenceNum" text DEFAULT NULL)
+RETURNS TABLE ("ID" text, "Division" text, "FamilyID" integer, "InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text,
+    "TransactionTypeID" smallint, "TransactionType" text, "Void" text, "Credits" numeric, "Debits" numeric, "Balance" numeric,
+    "ReferenceNo" text, "PPBalance" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (SELECT * FROM "FamilyFee_Ledger"("criDataSource")),
+    bal AS (SELECT l."InvoiceID", sum(l."Total") AS balance FROM l WHERE NOT l."Void" GROUP BY l."InvoiceID")
+    SELECT l."InvoiceID" || '-' || l."TransactionTypeID" || '-' || to_char(l."InvoiceDate", 'YYYYMMDD') || '-' || l."Void"::integer,
+           d."Division"::text, l."FamilyID", l."InvoiceID", l."InvoiceDate", to_char(l."InvoiceDate", 'MM/DD/YYYY'),
+           l."TransactionTypeID"::smallint, t."TransactionType"::text, CASE WHEN l."Void" THEN 'Yes' ELSE 'No' END,
+           sum(greatest(l."Total", 0)), sum(greatest(-l."Total", 0)), CASE WHEN l."Void" THEN 0 ELSE sum(l."Total") END,
+           max(l."ReferenceNo"), coalesce(bal.balance, 0)
+    FROM l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID" LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID" LEFT JOIN bal ON bal."InvoiceID" = l."InvoiceID"
+    WHERE "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
+      AND (coalesce("criInvoiceID", 0) = 0 OR l."InvoiceID" = "criInvoiceID")
+      AND ("criStartDate" IS NULL OR l."InvoiceDate" >= "criStartDate") AND ("criStopDate" IS NULL OR l."InvoiceDate" <= "criStopDate")
+      AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID")
+      AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID") AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+      AND (coalesce("criVoid", 2) NOT IN (0, 1) OR l."Void" = ("criVoid" = 1))
+      AND (nullif("criReferenceNum", '') IS NULL OR l."ReferenceNo" = "criReferenceNum")
+      AND (coalesce("criFamilyTerminatedStatus", 0) NOT IN (1, 2) OR (f."TermDate" IS NULL) = ("criFamilyTerminatedStatus" = 1))
+      AND (coalesce("criBalanceType", 0) NOT IN (1, 2) OR (coalesce(bal.balance, 0) <> 0) = ("criBalanceType" = 1))
+    GROUP BY l."InvoiceID", l."TransactionTypeID", l."InvoiceDate", l."Void", d."Division", l."FamilyID", t."TransactionType", bal.balance
+    ORDER BY l."InvoiceID", l."InvoiceDate", l."TransactionTypeID"
+$$;
+
+-- Written here because fee history needs it: the lines of one summary row.
+CREATE OR REPLACE FUNCTION "FamilyFeeHistoryDetail"("criInvoiceID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT NULL, "criVoid" boolean DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "TransactionType" text, "InvoiceDate" timestamp, "LedgerDate" timestamp, "ChildID" integer,
+    "ProgramID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text, "RateType" text,
+    "CareTime" text, "ReferenceNumber" text, "Description" text, "Units" numeric, "Rate" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", t."TransactionType"::text, l."InvoiceDate", l."LedgerDate", l."ChildID", coalesce(l."ProgramID", 0), l."ProviderID",
+           l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", ct."CareTime", l."ReferenceNo", l."Description", l."Units", l."Rate", l."Total"
+    FROM "FamilyFee_Ledger"("criDataSource") l LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID" LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
+    WHERE l."InvoiceID" = "criInvoiceID" AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+      AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID")
+      AND ("criVoid" IS NULL OR l."Void" = "criVoid")
+    ORDER BY l."LedgerID"
+$$;
+
+-- The invoices posted (for the invoice number search) with their balance.
+CREATE OR REPLACE FUNCTION "FamilyFeeHistory_InvoiceIDList"("criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "InvoiceTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", sum(CASE WHEN l."Void" THEN 0 ELSE l."Total" END) FROM "FamilyFee_Ledger"("criDataSource") l
+    GROUP BY l."InvoiceID" ORDER BY 1
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeHistory_VoidDivisionList"("criInvoiceID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criVoid" boolean DEFAULT NULL)
+RETURNS TABLE ("DivisionID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."DivisionID" FROM "FamilyFee_Ledger"("criDataSource") l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE l."InvoiceID" = "criInvoiceID" AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+      AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID")
+$$;
+
+-- Voids (criVoid true) or restores the transactions of an invoice of that date and type. Returns the rows changed.
+CREATE OR REPLACE FUNCTION "FamilyFeeHistory_Void"("criInvoiceID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT NULL, "criVoid" boolean DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    IF coalesce("criDataSource", 1) = 2 THEN
+        UPDATE "tarcARLedger" l SET "Void" = coalesce("criVoid", true) WHERE l."InvoiceID" = "criInvoiceID"
+            AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+            AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID");
+    ELSE
+        UPDATE "tblARLedger" l SET "Void" = coalesce("criVoid", true) WHERE l."InvoiceID" = "criInvoiceID"
+            AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+            AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID");
+    END IF;
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
