@@ -1,0 +1,10 @@
+<%@ Page Title="Projected Fees" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Projected Fees</h2>
+    <form method="get" action="<%= Url.Action("ListByDateRange") %>">
+        <label>Family ID <input name="FamilyID" /></label>
+        <label>Start <input name="StartDate" value="<%= CDate(ViewData("StartDate")).ToString("MM/dd/yyyy") %>" /></label>
+        <label>Stop <input name="StopDate" value="<%= CDate(ViewData("StopDate")).ToString("MM/dd/yyyy") %>" /></label>
+        <input type="submit" value="Show" />
+    </form>
+</asp:Content>
