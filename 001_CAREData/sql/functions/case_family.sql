@@ -53,4 +53,262 @@ LANGUAGE sql STABLE AS $$
       AND ps."ProviderID" IN (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
                               WHERE c."FamilyID" = "criFamilyID")
 $$;
+
+-- Family fees (FamilyIncomeFeeHistoryRepository.CalculateFamilyFee). An income record's totals: the monthly income
+-- amounts whose income source applies to the subsidy, and those that apply to the food program.
+-- sfrmFamilyIncomeFee_IncomeTotal is listed with the unreached procedures; the fee calculation runs it.
+CREATE OR REPLACE FUNCTION "sfrmFamilyIncomeFee_IncomeTotal"("criIncomeFeeID" integer DEFAULT NULL)
+RETURNS TABLE ("IncomeTotal" numeric, "FoodProgramIncomeTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(i."IncomeAmount") FILTER (WHERE s."ApplyToSubsidy"), 0),
+           coalesce(sum(i."IncomeAmount") FILTER (WHERE s."ApplyToFoodProgram"), 0)
+    FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+    WHERE i."IncomeFeeID" = "criIncomeFeeID"
+$$;
+
+-- How many of an income record's incomes come from a source that does not count towards the subsidy (such income
+-- carries no fee: CalculateFamilyFee waives the fee when the option SetWaiveFeeForIncomeEntryBasedOnIncomeSource
+-- is on). Listed for the case-child-provider helper; the fee calculation runs it.
+CREATE OR REPLACE FUNCTION "RequeryWaiveFee"("criIncomeFeeID" integer DEFAULT NULL) RETURNS SETOF integer
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+    WHERE i."IncomeFeeID" = "criIncomeFeeID" AND NOT s."ApplyToSubsidy"
+$$;
+
+-- The fee schedule (tblFamilyFeeDescription) that applies to a family on a date: the family's own schedule when it
+-- has one, else the schedule whose latest fee table in force on that date (today when none is given) is the newest.
+CREATE OR REPLACE FUNCTION "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"("criFamilyID" integer DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyFeeDescriptionID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT f."FamilyFeeSchedule" FROM "tblFamily" f WHERE f."FamilyID" = "criFamilyID"),
+                    (SELECT ff."FamilyFeeDescriptionID" FROM "tsysFamilyFee" ff
+                     WHERE ff."EffectiveDate" <= coalesce("criEffectiveDate", localtimestamp) AND ff."FamilyFeeDescriptionID" IS NOT NULL
+                     ORDER BY ff."EffectiveDate" DESC, ff."FamilyFeeDescriptionID" LIMIT 1), 0)
+$$;
+
+-- The fee for a family size and monthly income: in the schedule's fee table in force on the date (the newest
+-- EffectiveDate on or before it), the row of that size with the highest income bracket the income reaches.
+-- No row (an income below every bracket) means no fee. Schedule 0 takes every schedule's rows.
+CREATE OR REPLACE FUNCTION "spGetFamilyFee"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criSize" integer DEFAULT NULL, "criIncome" numeric DEFAULT NULL, "criFamilyFeeDescriptionID" integer DEFAULT NULL)
+RETURNS TABLE ("FTFee" numeric, "PTFee" numeric, "HourlyFee" numeric, "Rank" integer, "Percentile" numeric,
+    "FamilyIncome" numeric, "EffectiveDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH sched AS (
+        SELECT * FROM "tsysFamilyFee" ff
+        WHERE coalesce("criFamilyFeeDescriptionID", 0) = 0 OR ff."FamilyFeeDescriptionID" = "criFamilyFeeDescriptionID"
+    )
+    SELECT s."FTFee", s."PTFee", s."HourlyFee", s."Rank", s."Percentile", s."FamilyIncome", s."EffectiveDate"
+    FROM sched s
+    WHERE s."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM sched x WHERE x."EffectiveDate" <= coalesce("criEffectiveDate", localtimestamp))
+      AND s."FamilySize" = "criSize" AND s."FamilyIncome" <= coalesce("criIncome", 0)
+    ORDER BY s."FamilyIncome" DESC LIMIT 1
+$$;
+
+-- A family's income/fee records with the full-time and part-time fee each gives (FamilyController.FamilyFee,
+-- GetFamilyFees_Fee): its size and income total in its schedule on its fee effective date; a waived fee is 0.
+CREATE OR REPLACE FUNCTION "FamilyFees_FeeList"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("IncomeFeeID" integer, "FamilyID" integer, "FamilyFeeEffectiveDate" timestamp, "FullTimeFee" text,
+    "PartTimeFee" text, "WaiveFee" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT h."IncomeFeeID", h."FamilyID", h."FamilyFeeEffectiveDate",
+           CASE WHEN h."WaiveFee" THEN '0.00' ELSE to_char(coalesce(fee."FTFee", 0), 'FM999999990.00') END,
+           CASE WHEN h."WaiveFee" THEN '0.00' ELSE to_char(coalesce(fee."PTFee", 0), 'FM999999990.00') END,
+           h."WaiveFee"
+    FROM "tblFamilyIncomeFeeHistory" h
+    LEFT JOIN LATERAL "spGetFamilyFee"(h."FamilyID", h."FamilyFeeEffectiveDate", h."Size", h."IncomeTotal",
+        (SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"(h."FamilyID", h."FamilyFeeEffectiveDate") g)) fee ON true
+    WHERE h."FamilyID" = "criFamilyID"
+    ORDER BY h."FamilyFeeEffectiveDate" DESC NULLS LAST, h."IncomeFeeID" DESC
+$$;
+
+-- The full-fee rates of the family's children's schedule lines (FamilyController.FamilyFee).
+CREATE OR REPLACE FUNCTION "FamilyFees_FullFees"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "FamilyID" integer, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp,
+    "FullFeeRate" numeric, "RateType_Recurrence" text, "StartStopDate" text, "DateSort1" timestamp, "DateSort2" timestamp,
+    "PaymentType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", c."FamilyID", concat_ws(' ', c."FirstName", c."LastName"), s."StartDate", s."StopDate",
+           d."FullFeeRate", rt."RateType",
+           concat(to_char(s."StartDate", 'MM/DD/YYYY'), ' - ', to_char(s."StopDate", 'MM/DD/YYYY')),
+           s."StartDate", s."StopDate", pt."PaymentType"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    WHERE c."FamilyID" = "criFamilyID" AND coalesce(d."FullFeeRate", 0) <> 0
+    ORDER BY s."StartDate" DESC NULLS LAST, s."ScheduleID"
+$$;
+
+-- The family's invoices in the accounts-receivable ledger (tblARLedger, not voided), one row an invoice: charges
+-- (positive totals) are debits, split into fees (schedule lines) and other charges; payments and credits (negative
+-- totals) are credits; the balance is what is left. An invoice over 30 days old with a balance is red-flagged.
+-- PPBalance is the amount of the family's payment plans not voided. The payment plan screens
+-- (criIsPaymentPlanFrm 1) leave out invoices that a queued payment plan already holds.
+CREATE OR REPLACE FUNCTION "FamilyFees_Invoices"("criFamilyID" integer DEFAULT NULL, "criIsPaymentPlanFrm" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text, "Balance" numeric, "Credits" numeric,
+    "Debits" numeric, "ProgramID" integer, "RedFlag" boolean, "NotRedFlag" boolean, "QueueSubmissionDate" timestamp,
+    "PPBalance" integer, "OtherCharges" numeric, "Fees" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH inv AS (
+        SELECT l."InvoiceID", min(l."InvoiceDate") AS idate, sum(l."Total") AS balance,
+               coalesce(sum(-l."Total") FILTER (WHERE l."Total" < 0), 0) AS credits,
+               coalesce(sum(l."Total") FILTER (WHERE l."Total" > 0), 0) AS debits,
+               max(l."ProgramID") AS program, max(l."QueueSubmissionDate") AS queued,
+               coalesce(sum(l."Total") FILTER (WHERE l."Total" > 0 AND l."ScheduleID" IS NULL), 0) AS other,
+               coalesce(sum(l."Total") FILTER (WHERE l."Total" > 0 AND l."ScheduleID" IS NOT NULL), 0) AS fees
+        FROM "tblARLedger" l
+        WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void"
+        GROUP BY l."InvoiceID"
+    )
+    SELECT i."InvoiceID", i.idate, to_char(i.idate, 'MM/DD/YYYY'), i.balance, i.credits, i.debits, i.program,
+           i.balance > 0 AND i.idate <= localtimestamp - interval '30 days',
+           NOT (i.balance > 0 AND i.idate <= localtimestamp - interval '30 days'), i.queued,
+           (SELECT coalesce(round(sum(p."TotalAmount")), 0)::integer FROM "tblFamilyPaymentPlan" p
+            WHERE p."FamilyID" = "criFamilyID" AND NOT p."Void"),
+           i.other, i.fees
+    FROM inv i
+    WHERE coalesce("criIsPaymentPlanFrm", 0) <> 1 OR NOT EXISTS (
+              SELECT 1 FROM "tblFamilyPaymentPlanQueue" q
+              WHERE q."FamilyID" = "criFamilyID" AND NOT q."Void"
+                AND i."InvoiceID"::text = ANY (string_to_array(replace(coalesce(q."InvoiceIDs", ''), ' ', ''), ',')))
+    ORDER BY i.idate, i."InvoiceID"
+$$;
+
+-- A family member's name: the secondary parent's for a member coded S (tlkpFamilyMember), else the primary's.
+CREATE OR REPLACE FUNCTION "cf_ParentName"("criFamilyID" integer, "criFamilyMemberID" smallint) RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN m."FamilyMemberCode" ILIKE 'S%' THEN concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName")
+                ELSE concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName") END
+    FROM "tblFamily" f LEFT JOIN "tlkpFamilyMember" m ON m."FamilyMemberID" = "criFamilyMemberID"
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+-- Need statuses with the family member they belong to, rows of tlnkFamilyNeedStatus (FamilyNeedStatusList: those in
+-- force on the notice's effective date when a notice is given) or of the service needs (FamilyServiceNeedStatusList).
+CREATE OR REPLACE FUNCTION "cf_NeedStatusRows"("criFamilyID" integer, "criServiceNeeds" boolean, "criOn" timestamp)
+RETURNS TABLE ("ID" integer, "NeedStatusID" integer, "NeedStatus" text, "FamilyMemberCode" text, "PrimaryFirstName" text,
+    "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text, "FamilyMember" text,
+    "StatusStartDate" text, "StatusStopDate" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r.id, r."NeedStatusID", ns."NeedStatus", m."FamilyMemberCode", f."PrimaryFirstName", f."PrimaryLastName",
+           f."SecondaryFirstName", f."SecondaryLastName", m."FamilyMember",
+           to_char(r.startdate, 'MM/DD/YYYY'), to_char(r.stopdate, 'MM/DD/YYYY')
+    FROM (SELECT n."FamilyNeedStatusID" AS id, n."FamilyID", n."NeedStatusID", n."FamilyMemberID", n."StartDate" AS startdate, n."StopDate" AS stopdate
+          FROM "tlnkFamilyNeedStatus" n WHERE NOT "criServiceNeeds"
+          UNION ALL
+          SELECT s."FamilyServiceNeedID", s."FamilyID", s."NeedStatusID", s."FamilyMemberID", s."ServiceStartDate", s."ServiceStopDate"
+          FROM "tblFamilyServiceNeed" s WHERE "criServiceNeeds") r
+    JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    JOIN "tlkpNeedStatus" ns ON ns."NeedStatusID" = r."NeedStatusID"
+    LEFT JOIN "tlkpFamilyMember" m ON m."FamilyMemberID" = r."FamilyMemberID"
+    WHERE r."FamilyID" = "criFamilyID"
+      AND ("criOn" IS NULL OR (coalesce(r.startdate, '-infinity') <= "criOn" AND coalesce(r.stopdate, 'infinity') >= "criOn"))
+    ORDER BY r.startdate DESC NULLS LAST, r.id DESC
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyNeedStatusList"("criFamilyID" integer DEFAULT NULL, "criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "NeedStatusID" integer, "NeedStatus" text, "FamilyMemberCode" text, "PrimaryFirstName" text,
+    "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text, "FamilyMember" text,
+    "StatusStartDate" text, "StatusStopDate" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "cf_NeedStatusRows"("criFamilyID", false,
+        (SELECT n."EffectiveDate" FROM "tlnkFamilyNOA" n WHERE n."FamilyNOAID" = "criFamilyNOAID"))
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyServiceNeedStatusList"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "NeedStatusID" integer, "NeedStatus" text, "FamilyMemberCode" text, "PrimaryFirstName" text,
+    "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text, "FamilyMember" text,
+    "StatusStartDate" text, "StatusStopDate" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "cf_NeedStatusRows"("criFamilyID", true, NULL)
+$$;
+
+-- The school or employment service needs of a family with the day lines of each one's newest schedule, for the
+-- family dashboard (FamilyServiceNeedRepository.List_SchoolFamilyDashboard / List_EmploymentFamilyDashboard).
+CREATE OR REPLACE FUNCTION "cf_ServiceNeedDashboard"("criFamilyID" integer, "criSchool" boolean)
+RETURNS TABLE (id integer, parent text, name text, startdate timestamp, stopdate timestamp, variable boolean,
+    starttime timestamp, stoptime timestamp, hours numeric, weeklyhours numeric, days text, detailid integer,
+    parenttype integer, effective timestamp, scheduleid integer)
+LANGUAGE sql STABLE AS $$
+    SELECT n."FamilyServiceNeedID", "cf_ParentName"(n."FamilyID", n."FamilyMemberID"), n."Name",
+           coalesce(n."ServiceStartDate", n."StartDate"), coalesce(n."ServiceStopDate", n."StopDate"),
+           d."Variable", d."StartTime", d."StopTime", d."Hours", coalesce(d."WeeklyHours", s."WeeklyHours"),
+           concat_ws(',', CASE WHEN d."Sunday" THEN 'Su' END, CASE WHEN d."Monday" THEN 'M' END, CASE WHEN d."Tuesday" THEN 'Tu' END,
+                     CASE WHEN d."Wednesday" THEN 'W' END, CASE WHEN d."Thursday" THEN 'Th' END, CASE WHEN d."Friday" THEN 'F' END,
+                     CASE WHEN d."Saturday" THEN 'Sa' END),
+           d."FamilyServiceNeedScheduleDetailID", n."FamilyMemberID"::integer, s."EffectiveDate", s."FamilyServiceNeedScheduleID"
+    FROM "tblFamilyServiceNeed" n
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyServiceNeedSchedule" x WHERE x."FamilyServiceNeedID" = n."FamilyServiceNeedID"
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) s ON true
+    LEFT JOIN "tblFamilyServiceNeedScheduleDetail" d ON d."FamilyServiceNeedScheduleID" = s."FamilyServiceNeedScheduleID"
+    WHERE n."FamilyID" = "criFamilyID" AND CASE WHEN "criSchool" THEN n."School" ELSE n."Employment" END
+    ORDER BY coalesce(n."ServiceStartDate", n."StartDate") DESC NULLS LAST, n."FamilyServiceNeedID", d."FamilyServiceNeedScheduleDetailID"
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyEmployment_FamilyDashboard"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyEmploymentID" integer, "ParentName" text, "CompanyName" text, "StartDate" timestamp, "StopDate" timestamp,
+    "variable" boolean, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "DayString" text,
+    "ScheduleDetailID" integer, "ParentTypeID" integer, "EffectiveDate" timestamp, "ScheduleID" integer)
+LANGUAGE sql STABLE AS $$ SELECT * FROM "cf_ServiceNeedDashboard"("criFamilyID", false) $$;
+
+CREATE OR REPLACE FUNCTION "FamilySchool_FamilyDashboard"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilySchoolID" integer, "ParentName" text, "SchoolName" text, "StartDate" timestamp, "StopDate" timestamp,
+    "variable" boolean, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "DayString" text,
+    "ScheduleDetailID" integer, "ParentTypeID" integer, "EffectiveDate" timestamp, "ScheduleID" integer)
+LANGUAGE sql STABLE AS $$ SELECT * FROM "cf_ServiceNeedDashboard"("criFamilyID", true) $$;
+
+-- The food program eligibility status for a family size and monthly income on a date: the row of the newest table in
+-- force on that date whose income range holds the income; 'Waived' when the eligibility is waived.
+CREATE OR REPLACE FUNCTION "sfrmFamilyIncomeFee_FoodProgramEligibility"("criIncomeFeeID" integer DEFAULT NULL,
+    "criFoodProgramCertDate" timestamp DEFAULT NULL, "criFoodProgramSize" integer DEFAULT NULL,
+    "criFoodProgramIncomeTotal" numeric DEFAULT NULL, "criTemp" boolean DEFAULT NULL,
+    "criWaiveFoodProgramEligibility" boolean DEFAULT NULL)
+RETURNS TABLE ("Eligibility" text)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN coalesce("criWaiveFoodProgramEligibility", false) THEN 'Waived' ELSE
+        (SELECT st."FoodProgramEligibilityStatus" FROM "tlkpFoodProgramEligibility" e
+         JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = e."FoodProgramEligibilityStatusID"
+         WHERE e."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM "tlkpFoodProgramEligibility" x
+                                    WHERE x."EffectiveDate" <= coalesce("criFoodProgramCertDate", localtimestamp))
+           AND e."FamilySize" = "criFoodProgramSize"
+           AND coalesce("criFoodProgramIncomeTotal", 0) >= coalesce(e."IncomeStart", 0)
+           AND coalesce("criFoodProgramIncomeTotal", 0) <= coalesce(e."IncomeStop", 'infinity'::numeric)
+         ORDER BY e."IncomeStart" DESC NULLS LAST LIMIT 1) END
+$$;
+
+-- A family's income/fee records (all of them, or the one criIncomeFeeID names), newest first, each with its food
+-- program status, whether the family was on cash aid (CalWORKs) on its effective date, and the fees its size and
+-- income give (FamilyIncomeFeeHistoryRepository.List and Find). Listed for the utilities helper; the family income
+-- and fee screens need it first.
+CREATE OR REPLACE FUNCTION "FamilyIncomeFeeHistory_Detail"("criFamilyID" integer DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criIncomeFeeID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "FamilyID" integer, "IncomeAssessment" integer, "EffectiveDate" timestamp,
+    "FamilyFeeEffectiveDate" timestamp, "FoodProgramCertDate" timestamp, "Rank" smallint, "Size" smallint,
+    "Percentile" numeric, "IncomeTotal" numeric, "FoodProgramSize" smallint, "FoodProgramIncomeTotal" numeric,
+    "WaiveFee" boolean, "WaiveFoodProgramEligibility" boolean, "UpdateUserID" integer, "UpdateDate" timestamp,
+    "EntryUserID" integer, "EntryDate" timestamp, "FoodProgramEligibilityStatus" text, "TANF" text,
+    "FullTimeFee" numeric, "PartTimeFee" numeric, "Report801Aand801BSize" smallint)
+LANGUAGE sql STABLE AS $$
+    SELECT h."IncomeFeeID", h."FamilyID", h."IncomeAssessment", h."EffectiveDate", h."FamilyFeeEffectiveDate",
+           h."FoodProgramCertDate", h."Rank", h."Size", h."Percentile", h."IncomeTotal", h."FoodProgramSize",
+           h."FoodProgramIncomeTotal", h."WaiveFee", h."WaiveFoodProgramEligibility", h."UpdateUserID", h."UpdateDate",
+           h."EntryUserID", h."EntryDate",
+           (SELECT e."Eligibility" FROM "sfrmFamilyIncomeFee_FoodProgramEligibility"(h."IncomeFeeID", h."FoodProgramCertDate",
+                h."FoodProgramSize", h."FoodProgramIncomeTotal", false, h."WaiveFoodProgramEligibility") e),
+           CASE WHEN f."OnAid" AND (f."CashAidTermDate" IS NULL OR f."CashAidTermDate" >= h."EffectiveDate") THEN 'Yes' ELSE 'No' END,
+           CASE WHEN h."WaiveFee" THEN 0 ELSE coalesce(fee."FTFee", 0) END,
+           CASE WHEN h."WaiveFee" THEN 0 ELSE coalesce(fee."PTFee", 0) END,
+           h."Report801Aand801BSize"
+    FROM "tblFamilyIncomeFeeHistory" h
+    JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+    LEFT JOIN LATERAL "spGetFamilyFee"(h."FamilyID", h."FamilyFeeEffectiveDate", h."Size", h."IncomeTotal",
+        (SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"(h."FamilyID", h."FamilyFeeEffectiveDate") g)) fee ON true
+    WHERE (coalesce("criIncomeFeeID", 0) = 0 OR h."IncomeFeeID" = "criIncomeFeeID")
+      AND (coalesce("criIncomeFeeID", 0) <> 0 OR h."FamilyID" = "criFamilyID")
+      AND ("criEffectiveDate" IS NULL OR h."EffectiveDate" <= "criEffectiveDate")
+    ORDER BY h."EffectiveDate" DESC, h."IncomeFeeID" DESC
+$$;
 RESET check_function_bodies;
