@@ -1,5 +1,4 @@
 Imports System.Text.RegularExpressions
-Imports CAREData
 
 ''' <summary>
 ''' The family case file and its sub-screens (Case management, family side), driven over HTTP on the shared
@@ -35,16 +34,12 @@ Public Class FamilyScreenTests
         Assert.Contains("0 families found.", Site.GetPage("/CaseManagement/Family/Search?PrimarySecondary=2&showTerminated=2&familyName=" & lastName))
 
         Site.Post("/CaseManagement/Family/Update/" & id, "PrimaryFirstName", "Anne", "PrimaryLastName", lastName, "PrimaryHomePhone", "555.222.3333")
-        Using db As New CAREEntities
-            Dim family = db.Families.First(Function(f) f.ID = id)
-            Assert.Equal("Anne", family.PrimaryFirstName)
-            Assert.Equal("5552223333", family.PrimaryHomePhone)
-        End Using
+        Dim shown = Site.GetPage("/CaseManagement/Family/Show/" & id)
+        Assert.Contains("name=""PrimaryFirstName"" type=""text"" value=""Anne""", shown)
+        Assert.Contains("value=""5552223333""", shown)
 
         Dim refused = Site.Post("/CaseManagement/Family/Update/" & id, "PrimaryFirstName", "", "PrimaryLastName", lastName)
         Assert.Contains("The family record requires a Primary First Name.", refused)
-        Using db As New CAREEntities
-            Assert.Equal("Anne", db.Families.First(Function(f) f.ID = id).PrimaryFirstName)
-        End Using
+        Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
 End Class

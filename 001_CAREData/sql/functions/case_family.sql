@@ -40,20 +40,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY s."RowNum"
 $$;
 
--- The restrictions a user has on a family through its children's providers (SecurityValidator.
--- CheckUserDataRestrictionRights): one row, each right 0 when a provider restriction of the user on a provider that
--- serves one of the family's children withholds it, else 1; all NULL when no such restriction exists.
--- Listed with the unreached procedures; every family save runs it.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID"
-      AND ps."ProviderID" IN (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-                              WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- Family fees (FamilyIncomeFeeHistoryRepository.CalculateFamilyFee). An income record's totals: the monthly income
 -- amounts whose income source applies to the subsidy, and those that apply to the food program.
 -- sfrmFamilyIncomeFee_IncomeTotal is listed with the unreached procedures; the fee calculation runs it.
