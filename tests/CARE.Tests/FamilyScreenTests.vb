@@ -42,4 +42,37 @@ Public Class FamilyScreenTests
         Assert.Contains("The family record requires a Primary First Name.", refused)
         Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
+
+    ''' <summary>The family fee of an income record: its income total picks the highest bracket it reaches in the
+    ''' family's fee schedule, for its family size (FamilyIncomeFeeHistory/CalculateFamilyFees).</summary>
+    <Fact>
+    Public Sub FamilyFeeIsCalculatedFromTheIncomeBracket()
+        Dim id = AddFamily("Fee" & TestData.UniqueText())
+        Dim incomeFeeID = CInt(Sql("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Test schedule') RETURNING ""FamilyFeeDescriptionID""),
+                f AS (INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"")
+                      SELECT '2020-01-01', 3, v.i, v.ft, v.pt, 0, v.r, d.""FamilyFeeDescriptionID"" FROM d, (VALUES (2000, 5, 3, 1), (3000, 10, 6, 2)) v(i, ft, pt, r)),
+                u AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT ""FamilyFeeDescriptionID"" FROM d) WHERE ""FamilyID"" = " & id & ")
+            INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"")
+            VALUES (" & id & ", 0, '2024-01-01', '2024-02-01', 3, 0, false, false, true) RETURNING ""IncomeFeeID"""))
+        Sql("WITH s AS (INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID"")
+            INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") SELECT " & incomeFeeID & ", s.""IncomeSourceID"", a FROM s, unnest(ARRAY[1500, 1000]) a")
+
+        Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/CalculateFamilyFees"
+        Dim fee = Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString())
+        Assert.Contains("""IncomeTotal"":2500", fee)
+        Assert.Contains("""FTFee"":5.0000,""PTFee"":3.0000,""Rank"":1", fee)
+
+        Sql("UPDATE ""tlnkFamilyIncome"" SET ""IncomeAmount"" = 2000 WHERE ""IncomeFeeID"" = " & incomeFeeID & " AND ""IncomeAmount"" = 1500")
+        Assert.Contains("""FTFee"":10.0000,""PTFee"":6.0000,""Rank"":2", Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString()))
+    End Sub
+
+    ''' <summary>Runs SQL on the test database (CARE_PGPORT); the first value it returns.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Using connection As New Npgsql.NpgsqlConnection("Host=127.0.0.1;Port=" & If(Environment.GetEnvironmentVariable("CARE_PGPORT"), "5433") & ";Database=care;Username=care;Password=care")
+            connection.Open()
+            Using command As New Npgsql.NpgsqlCommand(text, connection)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
 End Class

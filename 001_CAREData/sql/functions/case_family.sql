@@ -247,14 +247,14 @@ RETURNS TABLE ("FamilySchoolID" integer, "ParentName" text, "SchoolName" text, "
 LANGUAGE sql STABLE AS $$ SELECT * FROM "cf_ServiceNeedDashboard"("criFamilyID", true) $$;
 
 -- The food program eligibility status for a family size and monthly income on a date: the row of the newest table in
--- force on that date whose income range holds the income; 'Waived' when the eligibility is waived.
+-- force on that date whose income range holds the income (empty when none does); 'Waived' when the eligibility is waived.
 CREATE OR REPLACE FUNCTION "sfrmFamilyIncomeFee_FoodProgramEligibility"("criIncomeFeeID" integer DEFAULT NULL,
     "criFoodProgramCertDate" timestamp DEFAULT NULL, "criFoodProgramSize" integer DEFAULT NULL,
     "criFoodProgramIncomeTotal" numeric DEFAULT NULL, "criTemp" boolean DEFAULT NULL,
     "criWaiveFoodProgramEligibility" boolean DEFAULT NULL)
 RETURNS TABLE ("Eligibility" text)
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN coalesce("criWaiveFoodProgramEligibility", false) THEN 'Waived' ELSE
+    SELECT CASE WHEN coalesce("criWaiveFoodProgramEligibility", false) THEN 'Waived' ELSE coalesce(
         (SELECT st."FoodProgramEligibilityStatus" FROM "tlkpFoodProgramEligibility" e
          JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = e."FoodProgramEligibilityStatusID"
          WHERE e."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM "tlkpFoodProgramEligibility" x
@@ -262,7 +262,7 @@ LANGUAGE sql STABLE AS $$
            AND e."FamilySize" = "criFoodProgramSize"
            AND coalesce("criFoodProgramIncomeTotal", 0) >= coalesce(e."IncomeStart", 0)
            AND coalesce("criFoodProgramIncomeTotal", 0) <= coalesce(e."IncomeStop", 'infinity'::numeric)
-         ORDER BY e."IncomeStart" DESC NULLS LAST LIMIT 1) END
+         ORDER BY e."IncomeStart" DESC NULLS LAST LIMIT 1), '') END
 $$;
 
 -- A family's income/fee records (all of them, or the one criIncomeFeeID names), newest first, each with its food
