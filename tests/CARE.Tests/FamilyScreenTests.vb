@@ -43,6 +43,16 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
 
+    ''' <summary>A parent's SSN may stand on one family only: a second family with it is refused, naming the first.</summary>
+    <Fact>
+    Public Sub DuplicateParentSSNIsRefused()
+        Dim ssn = (100000000 + (Guid.NewGuid().GetHashCode() And &H7FFFFFFF) Mod 500000000).ToString("000-00-0000")
+        Dim first = AddFamily("Ssn" & TestData.UniqueText(), "PrimarySSN", ssn)
+        Dim refused = Site.Post("/CaseManagement/Family/Create", "PrimaryFirstName", "Sue", "PrimaryLastName", "Ssn" & TestData.UniqueText(), "PrimarySSN", ssn)
+        Assert.Contains("Another primary or secondary parent with the same SSN: <a href=""/CaseManagement/family/Show/" & first & """>", refused)
+        Assert.DoesNotContain("<h2>Family ", refused)
+    End Sub
+
     ''' <summary>The family fee of an income record: its income total picks the highest bracket it reaches in the
     ''' family's fee schedule, for its family size (FamilyIncomeFeeHistory/CalculateFamilyFees).</summary>
     <Fact>
