@@ -297,4 +297,11 @@ LANGUAGE sql STABLE AS $$
       AND ("criEffectiveDate" IS NULL OR h."EffectiveDate" <= "criEffectiveDate")
     ORDER BY h."EffectiveDate" DESC, h."IncomeFeeID" DESC
 $$;
+
+-- The database server's version and names (Home/About). Listed for the case-child-provider helper; About needs it.
+CREATE OR REPLACE FUNCTION "GetSQLInformation"()
+RETURNS TABLE ("SQLVersion" text, "DataBaseName" text, "ServerName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT version(), current_database()::text, coalesce(host(inet_server_addr()), 'localhost') || ':' || current_setting('port')
+$$;
 RESET check_function_bodies;

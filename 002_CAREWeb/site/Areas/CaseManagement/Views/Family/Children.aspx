@@ -2,5 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Children</h3>
-    <% If ViewData("Children") IsNot Nothing Then Html.RenderPartial("_Rows", ViewData("Children")) %>
+    <% If ViewData("Children") IsNot Nothing Then Html.RenderPartial("_ResultRows", ViewData("Children")) %>
 </asp:Content>

@@ -5,7 +5,7 @@
     <p>Total balance <%= ViewData("TotalBalance") %>; payment plan balance <%= ViewData("PPTotalBalance") %>; over 30 days <%= ViewData("OverDue30Days") %></p>
     <% For Each key In New String() {"Children", "ChildrenSchedule", "Eligibility", "Income", "NeedStatus", "Reminder", "Invoices"} %>
     <h4><%= key %></h4>
-    <% If ViewData(key) IsNot Nothing Then Html.RenderPartial("_Rows", ViewData(key)) %>
+    <% If ViewData(key) IsNot Nothing Then Html.RenderPartial("_ResultRows", ViewData(key)) %>
     <% Next %>
     <% Html.RenderAction("Dashboard_School", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>
     <% Html.RenderAction("Dashboard_Employment", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>

@@ -9,6 +9,6 @@
     <p>Total balance <%= ViewData("TotalBalance") %>; payment plan balance <%= ViewData("PPTotalBalance") %>; over 30 days <%= ViewData("OverDue30Days") %></p>
     <% For Each key In New String() {"FeeList", "FullFees", "Invoices"} %>
     <h4><%= key %></h4>
-    <% If ViewData(key) IsNot Nothing Then Html.RenderPartial("_Rows", ViewData(key)) %>
+    <% If ViewData(key) IsNot Nothing Then Html.RenderPartial("_ResultRows", ViewData(key)) %>
     <% Next %>
 </asp:Content>

@@ -2,5 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Transfers</h3>
-    <% If ViewData("lstTransferChildren") IsNot Nothing Then Html.RenderPartial("_Rows", ViewData("lstTransferChildren")) %>
+    <% If ViewData("lstTransferChildren") IsNot Nothing Then Html.RenderPartial("_ResultRows", ViewData("lstTransferChildren")) %>
 </asp:Content>

@@ -1,4 +1,4 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <h4>Employment</h4>
 <% If Model IsNot Nothing Then %><p>Most recent: <%= Html.Encode(Model.ID) %> (<%= If(Model.StartDate, "") %> – <%= If(Model.StopDate, "") %>)</p><% End If %>
-<% If ViewData("EmploymentSchedule") IsNot Nothing Then Html.RenderPartial("_Rows", ViewData("EmploymentSchedule")) %>
+<% If ViewData("EmploymentSchedule") IsNot Nothing Then Html.RenderPartial("_ResultRows", ViewData("EmploymentSchedule")) %>
