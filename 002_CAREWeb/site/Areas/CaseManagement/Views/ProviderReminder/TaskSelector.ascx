@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<% Html.RenderPartial("_Selector", Nothing, New ViewDataDictionary(ViewData) From {{"SelectorAction", Url.Action("UpdateTasks", New With {.providerID = ViewData("providerID"), .ProviderComplianceID = ViewData("providerComplianceID")})}, {"SelectorField", "assigned_tasks"}, {"Assigned", ViewData("AssignedTasks")}, {"Unassigned", ViewData("UnassignedTasks")}}) %>
