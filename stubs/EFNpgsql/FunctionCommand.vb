@@ -1,5 +1,7 @@
 ' Stands in for an Entity Framework 6 provider for PostgreSQL (NuGet serves none), written for this project:
-' the command EF runs for a function import. It is an NpgsqlCommand, except for an import that returns no rows:
+' the command EF runs for a query or a function import. It is an NpgsqlCommand whose rows are read whole before EF
+' sees them: Npgsql runs one reader a connection, where SQL Server (MultipleActiveResultSets) lets EF query again while
+' it reads (lazy loading in a loop). An import that returns no rows:
 ' EF reads the rows it affected from the reader, and SQL Server counts the rows a procedure changed, so the
 ' function's own integer result (its count) is handed back as RecordsAffected of an empty reader.
 ' OUT/INOUT values reach the output parameters through Npgsql as the function's row is read.
@@ -29,7 +31,7 @@ Friend NotInheritable Class FunctionCommand
     End Function
 
     Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
-        If Not _nonQuery Then Return _inner.ExecuteReader(behavior)
+        If Not _nonQuery Then Return ReadWhole(_inner.ExecuteReader())
         Dim count = -1
         Using r = _inner.ExecuteReader()
             If r.Read() AndAlso r.FieldCount = 1 AndAlso Not r.IsDBNull(0) AndAlso
@@ -125,6 +127,26 @@ Friend NotInheritable Class FunctionCommand
             Return _inner.Parameters
         End Get
     End Property
+
+    ' Every result set of the reader, in memory (a column whose name repeats, ignoring case, takes its ordinal too).
+    Private Shared Function ReadWhole(reader As DbDataReader) As DbDataReader
+        Dim data As New DataSet
+        Using reader
+            Do
+                Dim table = data.Tables.Add()
+                For i = 0 To reader.FieldCount - 1
+                    Dim name = reader.GetName(i)
+                    table.Columns.Add(If(table.Columns.Contains(name), name & "_" & i, name), reader.GetFieldType(i))
+                Next
+                Dim values(reader.FieldCount - 1) As Object
+                While reader.Read()
+                    reader.GetValues(values)
+                    table.Rows.Add(values)
+                End While
+            Loop While reader.NextResult()
+        End Using
+        Return data.CreateDataReader()
+    End Function
 End Class
 
 ' The reader of an import that returns no rows: no rows, only the count.

@@ -23,7 +23,13 @@ Public NotInheritable Class NpgsqlProviderServices
 
     Protected Overrides Function CreateDbCommandDefinition(providerManifest As DbProviderManifest, commandTree As DbCommandTree) As DbCommandDefinition
         Dim cmd = SqlGenerator.CreateCommand(commandTree)
-        Return CreateCommandDefinition(If(commandTree.CommandTreeKind = DbCommandTreeKind.Function, New FunctionCommand(cmd, DirectCast(commandTree, DbFunctionCommandTree).ResultType Is Nothing), CType(cmd, DbCommand)))
+        Select Case commandTree.CommandTreeKind
+            Case DbCommandTreeKind.Function
+                Return CreateCommandDefinition(New FunctionCommand(cmd, DirectCast(commandTree, DbFunctionCommandTree).ResultType Is Nothing))
+            Case DbCommandTreeKind.Query
+                Return CreateCommandDefinition(New FunctionCommand(cmd, False))
+        End Select
+        Return CreateCommandDefinition(cmd)
     End Function
 End Class
 
