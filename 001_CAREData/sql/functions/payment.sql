@@ -294,15 +294,22 @@ LANGUAGE sql STABLE AS $$
         AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
 $$;
 
+-- The columns of the attendance listing (TimeSheetEntry_subAttendance_Item).
+DO $$ BEGIN
+    IF to_regtype('"ppAttendanceItem"') IS NULL THEN
+        CREATE TYPE "ppAttendanceItem" AS ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer,
+            "AbsenceType" text, "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp,
+            "Hours" numeric, "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean,
+            "ScheduleID" integer, "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric,
+            "AttendanceID" integer, "Week" integer);
+    END IF;
+END $$;
+
 -- The days of attendance being edited: each day's times (tmpAttendanceHistoryDetail) beside the enrolled ones of the
 -- schedule detail, its absence and its week of the month.
 CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer, "AbsenceType" text,
-    "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp, "Hours" numeric,
-    "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean, "ScheduleID" integer,
-    "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "AttendanceID" integer, "Week" integer)
-LANGUAGE sql STABLE AS $$
+RETURNS SETOF "ppAttendanceItem" LANGUAGE sql STABLE AS $$
     SELECT t."AttendanceHistoryDetailID", a."AttendanceDate", trim(to_char(a."AttendanceDate", 'Day')),
            coalesce(ab."AbsenceTypeID", 0)::integer, at."AbsenceType", sd."StartTime", sd."StopTime", sd."Hours", t."TimeIn", t."TimeOut",
            coalesce(t."Hours", a."TotalHours"), t."ProgramID", p."ProgramName", coalesce(t."ClassroomID", a."ClassroomID"), c."ClassName",
@@ -435,6 +442,94 @@ LANGUAGE sql AS $$
     FROM excess e JOIN "tblTimeSheetResult" t ON t."ResultID" = e.first
     WHERE (SELECT count(*) FROM u) >= 0
     RETURNING 1
+$$;
+
+-- One day's attendance being edited (one detail of it, or all when criAttendanceDetailID is 0), as the listing gives it.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Find"("criAttendanceID" integer DEFAULT NULL, "criAttendanceDetailID" integer DEFAULT NULL)
+RETURNS SETOF "ppAttendanceItem" LANGUAGE sql STABLE AS $$
+    SELECT t.* FROM "tblAttendanceHistory" a, "TimeSheetEntry_subAttendance"(a."ChildID", a."ProviderID", a."AttendanceDate", a."AttendanceDate") t
+    WHERE a."AttendanceHistoryID" = "criAttendanceID" AND t."AttendanceID" = "criAttendanceID"
+      AND (coalesce("criAttendanceDetailID", 0) = 0 OR t."AttendanceHistoryDetailID" = "criAttendanceDetailID")
+$$;
+
+-- A time in and out for a day being edited; the day is recorded when it has no attendance yet. The new detail's ID.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Insert"("criAttendanceHistoryDetailID" integer DEFAULT NULL,
+    "criAttendanceDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criTimeIn" timestamp DEFAULT NULL,
+    "criTimeOut" timestamp DEFAULT NULL, "criHours" numeric DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criClassroomID" integer DEFAULT NULL,
+    "criScheduleDetailID" integer DEFAULT NULL, "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL,
+    "criPartTimeRate" numeric DEFAULT NULL, "criPay" boolean DEFAULT NULL) RETURNS TABLE ("ID" integer)
+LANGUAGE plpgsql AS $$
+DECLARE
+    att integer;
+BEGIN
+    SELECT a."AttendanceHistoryID" INTO att FROM "tblAttendanceHistory" a
+    WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = "criAttendanceDate"::date LIMIT 1;
+    IF att IS NULL THEN
+        INSERT INTO "tblAttendanceHistory" ("ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "Breakfast", "Lunch", "Snack", "Dinner")
+        VALUES ("criChildID", "criProviderID", nullif("criClassroomID", 0), "criAttendanceDate"::date, false, false, false, false)
+        RETURNING "AttendanceHistoryID" INTO att;
+    END IF;
+    RETURN QUERY INSERT INTO "tmpAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID",
+        "ScheduleDetailID", "RateTypeID", "FullTimeRate", "PartTimeRate", "Pay")
+    VALUES (att, "criTimeIn", "criTimeOut", coalesce("criHours", extract(epoch FROM "criTimeOut" - "criTimeIn") / 3600), nullif("criProgramID", 0),
+            nullif("criClassroomID", 0), nullif("criScheduleDetailID", 0), nullif("criRateTypeID", 0), "criFullTimeRate", "criPartTimeRate", coalesce("criPay", true))
+    RETURNING "AttendanceHistoryDetailID";
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Update"("criAttendanceHistoryDetailID" integer DEFAULT NULL,
+    "criAttendanceDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criTimeIn" timestamp DEFAULT NULL,
+    "criTimeOut" timestamp DEFAULT NULL, "criHours" numeric DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criClassroomID" integer DEFAULT NULL,
+    "criScheduleDetailID" integer DEFAULT NULL, "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL,
+    "criPartTimeRate" numeric DEFAULT NULL, "criPay" boolean DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" SET "TimeIn" = "criTimeIn", "TimeOut" = "criTimeOut",
+                   "Hours" = coalesce("criHours", extract(epoch FROM "criTimeOut" - "criTimeIn") / 3600), "ProgramID" = nullif("criProgramID", 0),
+                   "ClassroomID" = nullif("criClassroomID", 0), "ScheduleDetailID" = nullif("criScheduleDetailID", 0), "RateTypeID" = nullif("criRateTypeID", 0),
+                   "FullTimeRate" = "criFullTimeRate", "PartTimeRate" = "criPartTimeRate", "Pay" = coalesce("criPay", "Pay")
+               WHERE "AttendanceHistoryDetailID" = "criAttendanceHistoryDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_Delete"("criAttendanceHistoryDetailID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryDetailID" = "criAttendanceHistoryDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateRates"("criAttendanceHistoryID" integer DEFAULT NULL,
+    "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL, "criPartTimeRate" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" SET "RateTypeID" = "criRateTypeID", "FullTimeRate" = "criFullTimeRate", "PartTimeRate" = "criPartTimeRate"
+               WHERE "AttendanceHistoryID" = "criAttendanceHistoryID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The rate of the care time (1 full time, else part time) for the day, or (criUpdateAll) every day of the dates.
+CREATE OR REPLACE FUNCTION "sAttendanceHistoryDetail_TimeSheetEntry_UpdateRates_Bulk"("criAttendanceHistoryID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "cristopdate" timestamp DEFAULT NULL,
+    "criRateTypeID" integer DEFAULT NULL, "criCareTimeID" integer DEFAULT NULL, "criRates" numeric DEFAULT NULL, "criUpdateAll" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" t SET "RateTypeID" = "criRateTypeID",
+                   "FullTimeRate" = CASE WHEN "criCareTimeID" = 1 THEN "criRates" ELSE t."FullTimeRate" END,
+                   "PartTimeRate" = CASE WHEN "criCareTimeID" = 1 THEN t."PartTimeRate" ELSE "criRates" END
+               FROM "tblAttendanceHistory" a WHERE a."AttendanceHistoryID" = t."AttendanceHistoryID"
+                 AND CASE WHEN coalesce("criUpdateAll", 0) = 1
+                          THEN a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "cristopdate"
+                          ELSE a."AttendanceHistoryID" = "criAttendanceHistoryID" END RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The child's absence on the day: recorded with its type, or (type 0) taken away.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateAbsences"("criChildID" integer DEFAULT NULL,
+    "criAbsenceDate" timestamp DEFAULT NULL, "criAbsenceTypeID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblChildAbsence" WHERE "ChildID" = "criChildID" AND "AbsenceStartDate"::date = "criAbsenceDate"::date
+                   AND "AbsenceStopDate"::date = "criAbsenceDate"::date RETURNING 1),
+    i AS (INSERT INTO "tblChildAbsence" ("AbsenceTypeID", "ChildID", "AbsenceStartDate", "AbsenceStopDate", "EntryDate")
+          SELECT "criAbsenceTypeID", "criChildID", "criAbsenceDate"::date, "criAbsenceDate"::date, localtimestamp
+          WHERE coalesce("criAbsenceTypeID", 0) > 0 AND (SELECT count(*) FROM d) >= 0 RETURNING 1)
+    SELECT count(*)::integer FROM i
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
