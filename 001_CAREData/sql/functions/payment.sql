@@ -1359,6 +1359,93 @@ RETURNS integer LANGUAGE sql AS $$
     SELECT count(*)::integer FROM u
 $$;
 
+-- Check printing (VoucherReport PrintCheckReport): each voucher (not void, paid by check) the criteria select that no
+-- check pays yet gets a check numbered from criRptCheckNumberStart (else the bank account's next number), dated
+-- criRptCheckDate; the bank account's next number moves on. A duplicate run (criDuplicateRun) prints the checks that
+-- pay the vouchers again, numbers unchanged; criRptPreviouslyPrinted adds them to a first run. A row a payment line.
+CREATE OR REPLACE FUNCTION "srptCheck_CARENET"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criDuplicateRun" boolean DEFAULT NULL, "criProviderAddress" integer DEFAULT NULL, "criRptBankAccountID" integer DEFAULT NULL,
+    "criRptCheckNumberStart" integer DEFAULT NULL, "criRptCheckDate" timestamp DEFAULT NULL, "criRptPreviouslyPrinted" boolean DEFAULT NULL)
+RETURNS TABLE ("CheckNumber" integer, "CheckDate" timestamp, "CheckTotal" numeric, "TotalString" text, "VoucherID" integer, "PayTo" text,
+    "PayToAddress" text, "PayToCityStateZip" text, "PayToFooter" text, "ProviderName" text, "ChildName" text, "ProgramID" integer, "ProgramName" text,
+    "StartDate" timestamp, "StopDate" timestamp, "Units" numeric, "Rate" numeric, "RateType" text, "CareTime" text, "Total" numeric,
+    "IsDummyRecord" integer, "DuplicateValue" text, "DuplicateRun" boolean, "DirectDeposit" boolean, "PageCounter" integer, "DetailCount" integer,
+    "CurrentTime" text, "stub" integer, "lastpage" integer, "AgencyName" text, "AgencyAddress" text, "AgencyCityStateZip" text, "AgencyPhone" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "BankName" text, "BankAddress1" text, "BankAddress2" text, "BankCity" text,
+    "BankState" text, "BankZipCode" text, "BankIdentificationNumber1" text, "BankIdentificationNumber2" text, "TransitNumber" text,
+    "AccountNumber" text, "Signature1" text, "Signature2" text, "Logo" text, "QUADELIOPage" integer)
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    num integer;
+    chk integer;
+    printed integer[] := '{}';
+BEGIN
+    IF NOT coalesce("criDuplicateRun", false) THEN
+        num := coalesce("criRptCheckNumberStart", (SELECT b."NextCheckNumber" FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID"), 1);
+        FOR v IN SELECT l."BatchID", l."VoucherID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+                 WHERE l."DataSource" = 1 AND NOT l."Void" AND l."CheckID" IS NULL AND (l."PayFamily" = 1 OR NOT coalesce(p."DirectDeposit", false))
+                 GROUP BY l."BatchID", l."VoucherID" HAVING sum(l."Total") > 0 ORDER BY l."BatchID", l."VoucherID" LOOP
+            INSERT INTO "tblCheck" ("CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
+            VALUES (num, nullif("criRptBankAccountID", 0), coalesce("criRptCheckDate", localtimestamp::date), localtimestamp, false, false, false)
+            RETURNING "CheckID" INTO chk;
+            UPDATE "tblAPLedger" u SET "CheckID" = chk WHERE u."BatchID" = v."BatchID" AND u."VoucherID" = v."VoucherID" AND NOT u."Void";
+            printed := printed || chk;
+            num := num + 1;
+        END LOOP;
+        UPDATE "tlkpBankAccount" SET "NextCheckNumber" = greatest("NextCheckNumber", num) WHERE "BankAccountID" = "criRptBankAccountID";
+    END IF;
+    IF coalesce("criDuplicateRun", false) OR coalesce("criRptPreviouslyPrinted", false) THEN
+        printed := printed || ARRAY(SELECT DISTINCT l."CheckID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."CheckID" IS NOT NULL AND NOT l."Void");
+    END IF;
+    RETURN QUERY
+    SELECT k."CheckNumber", k."CheckDate", t.total, to_char(t.total, 'FM999,999,990.00'), l."VoucherID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"),
+           coalesce(p."MailAddress1", p."Address1"), concat_ws(' ', coalesce(p."MailCity", p."City") || ',', coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode")),
+           '', p."ProviderName", c."FirstName" || ' ' || c."LastName", l."ProgramID", g."ProgramName", l."StartDate", l."StopDate", l."Units", l."Rate",
+           rt."RateType", ct."CareTime", l."Total", 0, CASE WHEN coalesce("criDuplicateRun", false) THEN 'DUPLICATE' ELSE '' END,
+           coalesce("criDuplicateRun", false), k."DirectDeposit", 1, t.lines::integer, to_char(localtimestamp, 'HH12:MI AM'), 0, 1,
+           a."AgencyName", a."Address1", concat_ws(' ', a."City" || ',', a."State", a."ZipCode"), a."Phone", a."City", a."State", a."ZipCode",
+           b."BankName", b."Address1", b."Address2", b."City", b."State", b."ZipCode", b."BankIdentificationNumber1", b."BankIdentificationNumber2",
+           b."TransitNumber", b."BankAccountNumber", '', '', '', 0
+    FROM "tblAPLedger" l
+    JOIN "tblCheck" k ON k."CheckID" = l."CheckID"
+    JOIN (SELECT x."CheckID", sum(x."Total") AS total, count(*) AS lines FROM "tblAPLedger" x WHERE NOT x."Void" GROUP BY x."CheckID") t ON t."CheckID" = k."CheckID"
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = l."ProgramID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
+    LEFT JOIN "tlkpBankAccount" b ON b."BankAccountID" = k."BankAccountID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE k."CheckID" = ANY (printed) AND NOT l."Void"
+    ORDER BY k."CheckNumber", l."LedgerID";
+END
+$$;
+
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
 -- option voids whole batches or vouchers).
 CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
