@@ -115,10 +115,17 @@ Public Class PaymentScreenTests
         c.Queue()
         c.Post()
         Dim number = 5000 + CInt(c.Child) Mod 100000
-        Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number + 1}) RETURNING ""BankAccountID""")
-        Dim check = PaymentCase.Scalar($"INSERT INTO ""tblCheck"" (""CheckNumber"", ""BankAccountID"", ""CheckDate"", ""CheckPrintedDate"", ""DirectDeposit"", ""Void"", ""Reconciled"")
-            VALUES ({number}, {bank}, '2026-12-02', '2026-12-02', false, false, false) RETURNING ""CheckID""")
-        PaymentCase.Scalar($"UPDATE ""tblAPLedger"" SET ""CheckID"" = {check} WHERE ""ChildID"" = {c.Child}")
+        Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number}) RETURNING ""BankAccountID""")
+        PaymentCase.Scalar("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('CheckFormat', 'CheckStubFormat', 'PrintCheckNumber');
+            INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CheckFormat', '1'), ('CheckStubFormat', '0'), ('PrintCheckNumber', '1')")
+
+        ' Print the voucher's check from the bank account's next number (the print form posts to the voucher report).
+        Assert.Contains("Print checks", Site.GetPage(Area & "CheckRegister/PrintCheck"))
+        Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, "/Reports/VoucherReport/PrintCheckReport",
+            SiteFixture.Form("DivisionID", "0", "ChildID", c.Child, "DataSource", "1", "CheckBankAccountID", bank.ToString(), "CheckDate", "12/2/2026", "CheckRun", "False", "Address", "1")))
+        Assert.StartsWith("%PDF-", pdf)
+        Assert.Contains($"({number}) Tj", pdf)
+        Dim check = PaymentCase.Scalar($"SELECT ""CheckID"" FROM ""tblCheck"" WHERE ""BankAccountID"" = {bank} AND ""CheckNumber"" = {number}")
 
         Assert.Contains("Check Register", Site.GetPage(Area & "CheckRegister"))
         Dim list = $"CheckRegister/ShowList?bankAccountID={bank}&checkDateFrom=12/1/2026&checkDateTo=12/31/2026&void=0&cleared=0&dataSource=1"

@@ -50,18 +50,22 @@ $$;
 -- hours): hours for an hourly rate, days for a daily one, a fifth of the days for a weekly one, the month's share of
 -- days for a monthly one. The care time follows the hours a day (tlkpCareTime); the rate is the detail's full or
 -- part time rate, capped at the RMR (RMRCapped). The family's co-payment for the care time is taken off each unit.
--- Other options (family fees) are the family fee part's.
+-- Options 3 to 5 (family fees) are the family fee part's (spCalc_FamilyFee).
 CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
     "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
     "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
-    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" boolean DEFAULT NULL,
+    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
     "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
 LANGUAGE plpgsql AS $$
 DECLARE
     n integer := 0;
 BEGIN
+    IF "criOption" IN (3, 4, 5) THEN
+        RETURN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID", "criProgramID", "criProgramGroupID",
+            "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID", "criPreviouslyBilled");
+    END IF;
     IF coalesce("criOption", 1) <> 1 THEN RETURN 0; END IF;
     DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = "criUserID"
         AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
@@ -1385,7 +1389,7 @@ CREATE OR REPLACE FUNCTION "srptCheck_CARENET"(
 RETURNS TABLE ("CheckNumber" integer, "CheckDate" timestamp, "CheckTotal" numeric, "TotalString" text, "VoucherID" integer, "PayTo" text,
     "PayToAddress" text, "PayToCityStateZip" text, "PayToFooter" text, "ProviderName" text, "ChildName" text, "ProgramID" integer, "ProgramName" text,
     "StartDate" timestamp, "StopDate" timestamp, "Units" numeric, "Rate" numeric, "RateType" text, "CareTime" text, "Total" numeric,
-    "IsDummyRecord" integer, "DuplicateValue" text, "DuplicateRun" boolean, "DirectDeposit" boolean, "PageCounter" integer, "DetailCount" integer,
+    "IsDummyRecord" integer, "DuplicateValue" integer, "DuplicateRun" boolean, "DirectDeposit" boolean, "PageCounter" integer, "DetailCount" integer,
     "CurrentTime" text, "stub" integer, "lastpage" integer, "AgencyName" text, "AgencyAddress" text, "AgencyCityStateZip" text, "AgencyPhone" text,
     "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "BankName" text, "BankAddress1" text, "BankAddress2" text, "BankCity" text,
     "BankState" text, "BankZipCode" text, "BankIdentificationNumber1" text, "BankIdentificationNumber2" text, "TransitNumber" text,
@@ -1426,7 +1430,7 @@ BEGIN
     SELECT k."CheckNumber", k."CheckDate", t.total, to_char(t.total, 'FM999,999,990.00'), l."VoucherID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"),
            coalesce(p."MailAddress1", p."Address1"), concat_ws(' ', coalesce(p."MailCity", p."City") || ',', coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode")),
            '', p."ProviderName", c."FirstName" || ' ' || c."LastName", l."ProgramID", g."ProgramName", l."StartDate", l."StopDate", l."Units", l."Rate",
-           rt."RateType", ct."CareTime", l."Total", 0, CASE WHEN coalesce("criDuplicateRun", false) THEN 'DUPLICATE' ELSE '' END,
+           rt."RateType", ct."CareTime", l."Total", 0, coalesce("criDuplicateRun", false)::integer,
            coalesce("criDuplicateRun", false), k."DirectDeposit", 1, t.lines::integer, to_char(localtimestamp, 'HH12:MI AM'), 0, 1,
            a."AgencyName", a."Address1", concat_ws(' ', a."City" || ',', a."State", a."ZipCode"), a."Phone", a."City", a."State", a."ZipCode",
            b."BankName", b."Address1", b."Address2", b."City", b."State", b."ZipCode", b."BankIdentificationNumber1", b."BankIdentificationNumber2",
