@@ -144,6 +144,71 @@ BEGIN
 END
 $$;
 
+-- spCalc as the list view (Calculate_Multiple) calls it, with criUseAttendance a number: 0 for the schedule.
+CREATE OR REPLACE FUNCTION "spCalc"("criUseAttendance" integer, "criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criProgramID" => "criProgramID",
+        "criScheduleID" => "criScheduleID", "criProviderID" => "criProviderID", "criProviderAPID" => "criProviderAPID", "criStartDate" => "criStartDate",
+        "criStopDate" => "criStopDate", "criUserID" => "criUserID", "criDivisionID" => "criDivisionID", "criSpecialistID" => "criSpecialistID",
+        "criUseAttendance" => "criUseAttendance" <> 0, "criIncludeAttendance" => "criIncludeAttendance")
+$$;
+
+-- The schedules the list view selects (paying the family or starting nowhere, for its checks).
+CREATE OR REPLACE FUNCTION "ppSchedules"(div integer, d1 timestamp, d2 timestamp, child integer, prov integer, prog integer, spec integer)
+RETURNS SETOF "tblSchedule" LANGUAGE sql STABLE AS $$
+    SELECT s.* FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(child, 0) = 0 OR s."ChildID" = child)
+      AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+      AND (coalesce(prog, 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = s."ScheduleID" AND d."ProgramID" = prog))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = f."FamilyID" AND x."SpecialistID" = spec))
+      AND coalesce(s."StartDate", d1) <= d2 AND coalesce(s."StopDate", d2) >= d1
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_ValidatePayFamily"("criDivisionID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppSchedules"("criDivisionID", "criStartDate", "criStopDate", "criChildID", "criProviderID", "criProgramID", 0) s
+    WHERE s."PayFamily"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_ValidateNullScheduleStartDate"("criDivisionID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppSchedules"("criDivisionID", "criStartDate", "criStopDate", "criChildID", "criProviderID", "criProgramID",
+        "criSpecialistID") s WHERE s."StartDate" IS NULL
+$$;
+
+-- The user's calculated payments the list view selects, formatted for the list.
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_lstDetail_Multiple"("criDivisionID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "FamilyID" integer, "ProgramID" text, "ChildID" integer, "ProviderID" integer, "ScheduleID" integer, "ScheduleDetailID" integer,
+    "StartDate" text, "StopDate" text, "PayWho" text, "PaymentTypeID" integer, "PaymentTypeName" text, "CareTimeID" integer, "CareTimeName" text,
+    "RateTypeID" integer, "RateTypeName" text, "Rate" text, "Total" text, "SortField1" timestamp, "SortField2" timestamp, "SortField3" timestamp,
+    "SortID" integer, "Units" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."ResultID", r."FamilyID", g."ProgramName", r."ChildID", r."ProviderID", r."ScheduleID", r."ScheduleDetailID",
+           to_char(r."StartDate", 'MM/DD/YYYY'), to_char(r."StopDate", 'MM/DD/YYYY'),
+           CASE WHEN coalesce(s."PayFamily", false) THEN 'Family' ELSE 'Provider' END, r."PaymentTypeID", t."PaymentType", r."CareTimeID", ct."CareTime",
+           r."RateTypeID", rt."RateType", to_char(r."Rate", 'FM999999990.00'), to_char(r."Total", 'FM999999990.00'), r."StartDate", r."StopDate", NULL::timestamp,
+           row_number() OVER (ORDER BY r."ProviderID", r."ChildID", r."StartDate")::integer, to_char(r."Units", 'FM999999990.00')
+    FROM "tblTimeSheetResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    LEFT JOIN "tblSchedule" s ON s."ScheduleID" = r."ScheduleID" LEFT JOIN "tblProgram" g ON g."ProgramID" = r."ProgramID"
+    LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = r."PaymentTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = r."CareTimeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = r."RateTypeID"
+    WHERE r."UserID" = "criUserID" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+      AND (nullif("criProviderAPID", '') IS NULL OR p."ProviderAPID" = "criProviderAPID") AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = r."FamilyID" AND x."SpecialistID" = "criSpecialistID"))
+      AND r."StartDate" <= "criStopDate" AND r."StopDate" >= "criStartDate"
+    ORDER BY r."ProviderID", r."ChildID", r."StartDate"
+$$;
+
 -- The child's division for the entry's checks: 1 when the user may act on it.
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ValidateDivision"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
     "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,

@@ -25,5 +25,21 @@
         <label>Notes <input type="text" name="Notes" /></label>
         <input type="submit" value="Submit" />
     </form>
+    <% If ViewData("View") = 2 Then %>
+    <h3>Several children</h3>
+    <% Dim list = Sub() %>
+        <label>Division <input type="text" name="DivisionID" value="0" /></label>
+        <label>Start date <input type="text" name="Startdate" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
+        <label>Stop date <input type="text" name="Stopdate" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+        <label>Provider <input type="text" name="ProviderID" /></label> <label>Provider AP ID <input type="text" name="ProviderAPID" /></label>
+        <label>Program <input type="text" name="ProgramID" /></label> <label>Specialist <input type="text" name="SpecialistID" /></label>
+        <input type="hidden" name="IncludeAttendance" value="0" />
+    <% End Sub %>
+    <form method="post" action="<%= Url.Action("ValidateMultiple") %>"><% list() %><input type="submit" value="Check schedules" /></form>
+    <form method="post" action="<%= Url.Action("CalculatePayment_Multiple") %>"><% list() %>
+        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2">Attendance</option></select></label>
+        <input type="submit" value="Calculate" /></form>
+    <form method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
+    <% End If %>
     <p><%= Html.ActionLink("Clear", "Clear") %> | <%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
 </asp:Content>
