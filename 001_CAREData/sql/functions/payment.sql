@@ -601,6 +601,35 @@ LANGUAGE sql AS $$
     SELECT count(*)::integer FROM i
 $$;
 
+-- The schedule's other rates (tblOtherRateType).
+CREATE OR REPLACE FUNCTION "ppOtherRates"(scheds integer[])
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT o."OtherRateTypeID", rt."RateType", ct."CareTime", pt."PaymentType", o."Description", o."Rate", o."RateTypeID", o."CareTimeID", o."PaymentTypeID"
+    FROM "tblOtherRateType" o LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = o."RateTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = o."CareTimeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = o."PaymentTypeID"
+    WHERE o."ScheduleID" = ANY (scheds) ORDER BY o."OtherRateTypeID"
+$$;
+
+CREATE OR REPLACE FUNCTION "GetScheduleOtherRates"("criScheduleID" integer DEFAULT NULL, "criScheduleDetailID" integer DEFAULT NULL,
+    "criCareTimeCode" text DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL, "criAction" integer DEFAULT NULL)
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ppOtherRates"(ARRAY["criScheduleID"])
+$$;
+
+-- The other rates of the child's schedules at the provider over the dates.
+CREATE OR REPLACE FUNCTION "GetAllActiveOtherRates"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ppOtherRates"(ARRAY(SELECT s."ScheduleID" FROM "tblSchedule" s WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+        AND coalesce(s."StartDate", "criStopDate") <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"))
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
