@@ -1544,6 +1544,37 @@ BEGIN
 END
 $$;
 
+-- Printing the selected vouchers' checks from criRptCheckNumberStart would reuse a number the bank account has
+-- printed: 1, else 0.
+CREATE OR REPLACE FUNCTION "CheckDuplicate"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criRptBankAccountID" integer DEFAULT NULL, "criRptCheckNumberStart" integer DEFAULT NULL,
+    "criRptCheckDate" timestamp DEFAULT NULL, "criRptPreviouslyPrinted" boolean DEFAULT NULL,
+    "criProviderAddress" integer DEFAULT NULL, "criDuplicateRun" boolean DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    WITH n AS (SELECT count(DISTINCT (l."BatchID", l."VoucherID")) AS checks FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+               WHERE l."DataSource" = 1 AND NOT l."Void" AND l."CheckID" IS NULL)
+    SELECT (EXISTS (SELECT 1 FROM "tblCheck" k, n WHERE k."BankAccountID" = "criRptBankAccountID"
+                    AND k."CheckNumber" BETWEEN "criRptCheckNumberStart" AND "criRptCheckNumberStart" + greatest(n.checks, 1) - 1))::integer
+$$;
+
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
 -- option voids whole batches or vouchers).
 CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_VoidPayment"("criBatchID" integer DEFAULT NULL, "criVoucherID" integer DEFAULT NULL,
