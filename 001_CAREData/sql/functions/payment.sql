@@ -630,6 +630,21 @@ LANGUAGE sql STABLE AS $$
         AND coalesce(s."StartDate", "criStopDate") <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"))
 $$;
 
+-- A waived delinquent fee for the child at the provider over the dates (tblProviderPaymentWaivedDelinquentFee): the
+-- family fee the calculated payments take off, with their rate type and care time.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_CreateFeeOffset"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH i AS (INSERT INTO "tblProviderPaymentWaivedDelinquentFee" ("ChildID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Amount",
+                   "WaivedDelinquentFee")
+               SELECT "criChildID", "criProviderID", "criStartDate", "criStopDate", min(r."CareTimeID"), min(r."RateTypeID"),
+                      coalesce(sum(greatest(r."Rate" * coalesce(r."Units", 0) - r."Total", 0)), 0), 1
+               FROM "tblTimeSheetResult" r WHERE r."ChildID" = "criChildID" AND r."ProviderID" = "criProviderID"
+                 AND r."StartDate" <= "criStopDate" AND r."StopDate" >= "criStartDate" AND NOT r."InExcessOfMonthlyRMR"
+               RETURNING 1)
+    SELECT count(*)::integer FROM i
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
