@@ -6,8 +6,10 @@
         <label>Division <input type="text" name="DivisionID" value="0" /></label>
         <label>Submitted from <input type="text" name="DateSubmittedFrom" /></label>
         <label>to <input type="text" name="DateSubmittedTo" /></label>
-        <label>Provider <input type="text" name="ProviderID" /></label>
+        <label>Provider <input type="text" name="ProviderID_Criteria" /></label>
         <label>Child <input type="text" name="ChildID" /></label>
+        <input type="hidden" name="MethodOfPayment" value="0" /><input type="hidden" name="PayFamily" value="2" />
+        <input type="hidden" name="fixedPayments" value="2" /><input type="hidden" name="OnHold" value="2" /><input type="hidden" name="SortBy" value="0" />
         <input type="submit" value="Print" />
     </form>
 </asp:Content>
