@@ -645,6 +645,37 @@ LANGUAGE sql AS $$
     SELECT count(*)::integer FROM i
 $$;
 
+-- An attendance sheet (tblTimeSheet) to pay from: 0 when it can be, 1 when there is none, 2 when its dates are paid.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_ValidateTimeSheetID"("criTimeSheetID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT CASE WHEN "ppDuplicates"(t."ChildID", t."ProviderID", 0, t."StartDate", t."StopDate", false) > 0 THEN 2 ELSE 0 END
+                     FROM "tblTimeSheet" t WHERE t."TimeSheetID" = "criTimeSheetID"), 1)
+$$;
+
+-- Each week's hours of the attendance being edited: those in evenings (ending after 6 pm) or at weekends, all of them,
+-- and the first's share (a fraction, as TotalWeeklyHours reads them).
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance_TotalEveningWeekend"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("WeekNum" integer, "EveningWeekendHours" numeric, "RegHours" numeric, "EveningWeekendPercent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT w."Week", coalesce(sum(h) FILTER (WHERE ew), 0), coalesce(sum(h), 0),
+           coalesce(round(coalesce(sum(h) FILTER (WHERE ew), 0) / nullif(sum(h), 0), 4), 0)
+    FROM (SELECT a."Week", coalesce(a."Hours", 0) AS h,
+                 extract(isodow FROM a."AttendanceDate") > 5 OR coalesce(a."TimeOut"::time > '18:00', false) AS ew
+          FROM "TimeSheetEntry_subAttendance"("criChildID", "criProviderID", "criStartDate", "criStopDate") a) w
+    GROUP BY w."Week" ORDER BY w."Week"
+$$;
+
+-- The child's division for a waived delinquent fee: 1 when the user may act on it.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetWaivedDelinquentFee_ValidateDivision"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criControlNumber" text DEFAULT NULL,
+    "criScheduleOrPayment" text DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "sfrmTimeSheetEntry_ValidateDivision"("criChildID", "criProviderID", "criProviderAPID", "criProgramID", "criDivisionID",
+        "criStartDate", "criStopDate", "criControlNumber", "criScheduleOrPayment", "criUserID")
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
