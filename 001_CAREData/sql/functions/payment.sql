@@ -676,6 +676,31 @@ LANGUAGE sql STABLE AS $$
         "criStartDate", "criStopDate", "criControlNumber", "criScheduleOrPayment", "criUserID")
 $$;
 
+-- Best interest absence days (absence type code BI) of the child in the fiscal year (from July) of a date, leaving out
+-- one absence and one day.
+CREATE OR REPLACE FUNCTION "ppBestInterestDays"(child integer, asof timestamp, skipabsence integer, skipday timestamp) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT (date_trunc('year', asof - interval '6 months') + interval '6 months')::date AS d1)
+    SELECT count(DISTINCT g::date)::integer FROM fy, "tblChildAbsence" x JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = x."AbsenceTypeID",
+        generate_series(greatest(x."AbsenceStartDate", fy.d1), least(x."AbsenceStopDate", fy.d1 + interval '1 year - 1 day'), interval '1 day') g
+    WHERE x."ChildID" = child AND trim(t."AbsenceTypeCode") = 'BI' AND x."ChildAbsenceID" IS DISTINCT FROM skipabsence
+      AND g::date IS DISTINCT FROM skipday::date
+$$;
+
+-- With the absence being entered for the day: the child's best interest days in its fiscal year.
+CREATE OR REPLACE FUNCTION "AttendanceEntry_ValidateBestInterest"("criChildID" integer DEFAULT NULL, "criAbsenceDate" timestamp DEFAULT NULL,
+    "criAbsenceTypeID" integer DEFAULT NULL, "criView" integer DEFAULT NULL) RETURNS TABLE ("Days" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ppBestInterestDays"("criChildID", "criAbsenceDate", NULL, "criAbsenceDate") + 1
+$$;
+
+-- With the absence being saved (its days in place of its old ones): the child's best interest days in its fiscal year.
+CREATE OR REPLACE FUNCTION "ChildAbsence_ValidateBestInterest"("criChildAbsenceID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAbsenceTypeID" integer DEFAULT NULL) RETURNS TABLE ("Days" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ppBestInterestDays"("criChildID", "criStartDate", "criChildAbsenceID", NULL) + ("criStopDate"::date - "criStartDate"::date + 1)
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
