@@ -701,6 +701,13 @@ LANGUAGE sql STABLE AS $$
     SELECT "ppBestInterestDays"("criChildID", "criStartDate", "criChildAbsenceID", NULL) + ("criStopDate"::date - "criStartDate"::date + 1)
 $$;
 
+-- The share of the schedule's hours of the payment type in evenings or at weekends (percent) for the RMR multiplier.
+CREATE OR REPLACE FUNCTION "ValidateRMR_EveningWeekendPercentage"("criScheduleID" integer DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL) RETURNS TABLE ("Percent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "TimeSheetEdit_CalculateEveningWeekendPercent"("criScheduleID", "criPaymentTypeID")
+$$;
+
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH d AS (DELETE FROM "tblTimeSheetResult" WHERE "UserID" = "criUserID" RETURNING 1) SELECT count(*)::integer FROM d
