@@ -478,3 +478,12 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('ProviderDisableNotificationOfCopyMainAddress', '0'), ('AllowAPIDDuplicate', '0'),
         ('AllowDupProviderEmail', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- System options that the provider payment screens, the voucher export and check printing read without a default
+-- (formats: the standard ones; switches off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT v.n, v.v FROM (VALUES
+        ('VoucherExportFormat', '0'), ('ExportFileSummaryReport', 'False'), ('DirectDepositExportFormat', '1'),
+        ('EnableDirectDepositExport', 'False'), ('CheckFormat', '1'), ('CheckStubFormat', '0'), ('PrintCheckNumber', '1'),
+        ('TimeSheetPreventExcessOfMonthlyRMR', '0'), ('IgnoreEveningWeekend', '0'), ('PreVoucherReportFormat', '0'),
+        ('VoucherReportFormat', '0'), ('ApplyProviderPaymentQueueFilter', 'False')) v(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
