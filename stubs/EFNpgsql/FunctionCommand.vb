@@ -40,7 +40,7 @@ Friend NotInheritable Class FunctionCommand
                 If TypeOf v Is Integer OrElse TypeOf v Is Long OrElse TypeOf v Is Short Then count = CInt(v)
             End If
         End Using
-        Return New CountReader(count)
+        Return New MemoryReader(New DataSet, count)
     End Function
 
     Public Overrides Function ExecuteScalar() As Object
@@ -145,20 +145,31 @@ Friend NotInheritable Class FunctionCommand
                 End While
             Loop While reader.NextResult()
         End Using
-        Return data.CreateDataReader()
+        Return New MemoryReader(data, -1)
     End Function
 End Class
 
-' The reader of an import that returns no rows: no rows, only the count.
-Friend NotInheritable Class CountReader
+' The rows of a command, read whole (none for an import that returns no rows, only the count it hands back).
+' A value reaches EF as the type it asks for, as Npgsql's own getters convert (smallint to Byte and the like).
+Friend NotInheritable Class MemoryReader
     Inherits DbDataReader
 
+    Private ReadOnly _data As DataSet
     Private ReadOnly _count As Integer
+    Private _table As Integer
+    Private _row As Integer = -1
     Private _closed As Boolean
 
-    Friend Sub New(count As Integer)
+    Friend Sub New(data As DataSet, count As Integer)
+        _data = data
         _count = count
     End Sub
+
+    Private ReadOnly Property Table As DataTable
+        Get
+            Return If(_table < _data.Tables.Count, _data.Tables(_table), New DataTable())
+        End Get
+    End Property
 
     Public Overrides ReadOnly Property RecordsAffected As Integer
         Get
@@ -177,22 +188,25 @@ Friend NotInheritable Class CountReader
     End Sub
 
     Public Overrides Function Read() As Boolean
-        Return False
+        _row += 1
+        Return _row < Table.Rows.Count
     End Function
 
     Public Overrides Function NextResult() As Boolean
-        Return False
+        _table += 1
+        _row = -1
+        Return _table < _data.Tables.Count
     End Function
 
     Public Overrides ReadOnly Property HasRows As Boolean
         Get
-            Return False
+            Return Table.Rows.Count > 0
         End Get
     End Property
 
     Public Overrides ReadOnly Property FieldCount As Integer
         Get
-            Return 0
+            Return Table.Columns.Count
         End Get
     End Property
 
@@ -203,14 +217,13 @@ Friend NotInheritable Class CountReader
     End Property
 
     Public Overrides Function GetEnumerator() As IEnumerator
-        Return New List(Of Object)().GetEnumerator()
+        Return New DbEnumerator(Me)
     End Function
 
     Public Overrides Function GetSchemaTable() As DataTable
-        Return New DataTable()
+        Return Table.CreateDataReader().GetSchemaTable()
     End Function
 
-    ' There is no row, so there is no value to get.
     Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
         Get
             Return GetValue(ordinal)
@@ -219,36 +232,48 @@ Friend NotInheritable Class CountReader
 
     Default Public Overrides ReadOnly Property Item(name As String) As Object
         Get
-            Return GetValue(0)
+            Return GetValue(GetOrdinal(name))
         End Get
     End Property
 
     Public Overrides Function GetValue(ordinal As Integer) As Object
-        Throw New InvalidOperationException("The function returned no rows.")
+        If _row < 0 OrElse _row >= Table.Rows.Count Then Throw New InvalidOperationException("There is no row to read.")
+        Return Table.Rows(_row)(ordinal)
+    End Function
+
+    Public Overrides Function GetFieldValue(Of T)(ordinal As Integer) As T
+        Dim value = GetValue(ordinal)
+        If TypeOf value Is T OrElse TypeOf value Is DBNull Then Return If(TypeOf value Is DBNull, Nothing, DirectCast(value, T))
+        Dim target = If(Nullable.GetUnderlyingType(GetType(T)), GetType(T))
+        Return DirectCast(If(target.IsEnum, [Enum].ToObject(target, value), Convert.ChangeType(value, target)), T)
     End Function
 
     Public Overrides Function GetValues(values() As Object) As Integer
-        Return GetValue(0)
+        Dim n = Math.Min(values.Length, FieldCount)
+        For i = 0 To n - 1
+            values(i) = GetValue(i)
+        Next
+        Return n
     End Function
 
     Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
-        Return GetValue(ordinal)
+        Return TypeOf GetValue(ordinal) Is DBNull
     End Function
 
     Public Overrides Function GetName(ordinal As Integer) As String
-        Return GetValue(ordinal)
+        Return Table.Columns(ordinal).ColumnName
     End Function
 
     Public Overrides Function GetOrdinal(name As String) As Integer
-        Return GetValue(0)
+        Return Table.Columns.IndexOf(name)
     End Function
 
     Public Overrides Function GetDataTypeName(ordinal As Integer) As String
-        Return GetValue(ordinal)
+        Return GetFieldType(ordinal).Name
     End Function
 
     Public Overrides Function GetFieldType(ordinal As Integer) As Type
-        Return GetValue(ordinal)
+        Return Table.Columns(ordinal).DataType
     End Function
 
     Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
@@ -260,7 +285,11 @@ Friend NotInheritable Class CountReader
     End Function
 
     Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
-        Return GetValue(ordinal)
+        Dim bytes = DirectCast(GetValue(ordinal), Byte())
+        If buffer Is Nothing Then Return bytes.Length
+        Dim n = CInt(Math.Max(0, Math.Min(length, bytes.Length - dataOffset)))
+        Array.Copy(bytes, dataOffset, buffer, bufferOffset, n)
+        Return n
     End Function
 
     Public Overrides Function GetChar(ordinal As Integer) As Char
@@ -268,7 +297,11 @@ Friend NotInheritable Class CountReader
     End Function
 
     Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
-        Return GetValue(ordinal)
+        Dim chars = GetString(ordinal).ToCharArray()
+        If buffer Is Nothing Then Return chars.Length
+        Dim n = CInt(Math.Max(0, Math.Min(length, chars.Length - dataOffset)))
+        Array.Copy(chars, dataOffset, buffer, bufferOffset, n)
+        Return n
     End Function
 
     Public Overrides Function GetDateTime(ordinal As Integer) As Date
