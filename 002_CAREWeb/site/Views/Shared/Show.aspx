@@ -9,7 +9,7 @@
         Dim key = If(Model Is Nothing, Nothing, If(Model.GetType().GetProperty("ID"), Model.GetType().GetProperties().FirstOrDefault(Function(p) p.Name.EndsWith("ID"))))
         Dim id = If(key Is Nothing, Nothing, key.GetValue(Model, Nothing))
     %>
-    <% If id IsNot Nothing AndAlso CLng(id) <> 0 Then %>
+    <% If id IsNot Nothing AndAlso Not {"", "0"}.Contains(id.ToString()) Then %>
     <p>
         <a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a>
         <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
