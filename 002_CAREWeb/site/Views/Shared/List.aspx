@@ -1,6 +1,18 @@
 <%@ Page Title="List" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <%-- The list of a screen, rendered in place by its content action: ListContent for List, and likewise
+         SchoolListContent for SchoolList, ListContentByEffectiveDate for ListByEffectiveDate; that action's
+         parameters are taken from the ViewData values of their names. --%>
+    <%
+        Dim content = CStr(ViewContext.RouteData.Values("action")).Replace("List", "ListContent")
+        Dim method = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = content)
+        If method Is Nothing Then content = "ListContent" : method = ViewContext.Controller.GetType().GetMethod("ListContent")
+        Dim values As New RouteValueDictionary
+        For Each p In method.GetParameters()
+            If ViewData(p.Name) IsNot Nothing Then values(p.Name) = ViewData(p.Name)
+        Next
+    %>
     <h2><%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
     <p><a href="<%= Url.Action("Add", New With {.parentId = ViewData("parentId")}) %>">Add</a></p>
-    <% Html.RenderAction("ListContent", New With {.parentId = ViewData("parentId")}) %>
+    <% Html.RenderAction(content, values) %>
 </asp:Content>
