@@ -2,7 +2,16 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Add <%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
     <form method="post" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>">
-        <% Html.RenderPartial("_Fields", Model) %>
+        <%
+            ' An Add that renders no record (AddVacationTemplate) shows a blank one of the controller's entity type.
+            Dim record = Model
+            Dim t = ViewContext.Controller.GetType()
+            Do Until record IsNot Nothing OrElse t Is Nothing OrElse (t.IsGenericType AndAlso t.Name.StartsWith("EntityListController"))
+                t = t.BaseType
+            Loop
+            If record Is Nothing AndAlso t IsNot Nothing Then record = Activator.CreateInstance(t.GetGenericArguments()(0))
+            Html.RenderPartial("_Fields", record)
+        %>
         <input type="submit" value="Save" />
     </form>
     <% Html.RenderPartial("_BackLink") %>
