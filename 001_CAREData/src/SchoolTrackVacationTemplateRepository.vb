@@ -109,8 +109,8 @@ Public Class SchoolTrackVacationTemplateRepository
 
         ' An empty start becomes Date.MinValue and matches any existing stop date. An empty stop
         ' becomes Date.MinValue and matches only rows with no start date.
-        Dim validStartDate As Date? = If(StartDate = "", Date.MinValue, StartDate)
-        Dim validStopDate As Date? = If(StopDate = "", Date.MinValue, StopDate)
+        Dim validStartDate As Date? = If(StartDate = "", Date.MinValue, CDate(StartDate))
+        Dim validStopDate As Date? = If(StopDate = "", Date.MinValue, CDate(StopDate))
 
         Dim overlappingVacations As Boolean = False
         If validStartDate.HasValue And validStopDate.HasValue Then

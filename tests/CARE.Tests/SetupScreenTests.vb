@@ -128,6 +128,37 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("You must enter a code.", refused)
     End Sub
 
+    <Fact>
+    Public Sub SchoolDistrictIsAddedRenamedFoundAndDeletedThroughItsCriteria()
+        Dim name = "District " & DateTime.Now.ToString("HHmmssfff")
+        Dim saved = Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", name)
+        Dim id = Regex.Match(saved, """DistrictID"":(\d+)").Groups(1).Value
+        Assert.Contains("value=""" & name & """", Site.GetPage("/Setup/SchoolDistrict/Index/" & id))
+
+        Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Edit", "DistrictID", id, "DistrictName", name & "E")
+        Assert.Contains("<td>" & name & "E</td>", Site.GetPage("/Setup/SchoolDistrict/Search?id=&Name=" & Uri.EscapeDataString(name)))
+
+        Site.Post("/Setup/SchoolDistrict/DeleteSchoolDistrict", "DistrictID", id)
+        Assert.DoesNotContain(name, Site.GetPage("/Setup/SchoolDistrict"))
+    End Sub
+
+    <Fact>
+    Public Sub RankScheduleIsCopiedToAnotherEffectiveDate()
+        Dim source = New Date(2000 + DateTime.Now.Second Mod 50, 1, 1)
+        Dim destination = source.AddMonths(6)
+        Dim add = Site.GetPage("/Setup/Rank/AddRank?EffectiveDate=" & source.ToString("MM/dd/yyyy"))
+        Assert.Contains("value=""" & source.ToString("MM/dd/yyyy") & """", add)
+        Site.Post(FormAction(add), "EffectiveDate", source.ToString("MM/dd/yyyy"), "FamilySize", "7", "FamilyIncome", "4321", "Percentile", "5", "Value", "2")
+
+        Site.Post("/Setup/Rank/CopyRankSchedule", "SourceDate", source.ToString("MM/dd/yyyy"), "DestinationDate", destination.ToString("MM/dd/yyyy"))
+        Assert.Contains("<td>4321.0000</td>", Site.GetPage("/Setup/Rank/ListByEffectiveDate?EffectiveDate=" & destination.ToString("MM/dd/yyyy")))
+
+        For Each effective In {source, destination}
+            Site.Post("/Setup/Rank/DeleteRankSchedule", "EffectiveDate", effective.ToString("MM/dd/yyyy"))
+            Assert.DoesNotContain("<td>4321.0000</td>", Site.GetPage("/Setup/Rank/ListByEffectiveDate?EffectiveDate=" & effective.ToString("MM/dd/yyyy")))
+        Next
+    End Sub
+
     ''' <summary>The form's action, where its fields are posted.</summary>
     Private Shared Function FormAction(page As String) As String
         Return WebUtility.HtmlDecode(Regex.Match(page, "<form method=""post"" action=""([^""]*)"">").Groups(1).Value)

@@ -4,7 +4,7 @@
     <% Dim id = CInt(ViewData("DistrictID")) %>
     <h2><%= Html.Encode(ViewData("SetupItemDisplay")) %></h2>
     <% Html.RenderPartial("_Search") %>
-    <% Html.RenderAction("Criteria", New With {.id = id}) %>
+    <% If id = 0 Then Html.RenderPartial("_Criteria") Else Html.RenderAction("Criteria", New With {.id = id}) %>
     <% If id <> 0 Then Html.RenderAction("SchoolAndVacationList", New With {.parentId = id, .id = CType(Nothing, Object)}) %>
     <% Html.RenderAction("ListContent") %>
 </asp:Content>
