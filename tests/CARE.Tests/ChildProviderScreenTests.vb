@@ -21,19 +21,19 @@ Public Class ChildProviderScreenTests
         Dim form = Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID)
         Assert.Contains("name=""FirstName""", form)
 
-        Dim refused = Site.Post("/CaseManagement/Child/Create", ChildProviderData.ChildFields(familyID, name, "")...)
+        Dim refused = Site.Post("/CaseManagement/Child/Create", ChildProviderData.ChildFields(familyID, name, ""))
         Assert.Contains("The child record requires a Birth Date.", refused)
 
         Dim childID = ChildProviderData.NewChild(Site, familyID, name)
         Dim found = Site.GetPage("/CaseManagement/Child/Search?showTerminated=2&childName=" & name)
         Assert.Contains("/CaseManagement/Child/Show/" & childID & """", found)
 
-        Dim updated = Site.Post("/CaseManagement/Child/Update/" & childID, ChildProviderData.ChildFields(familyID, name & "x", "03/04/2021")...)
+        Dim updated = Site.Post("/CaseManagement/Child/Update/" & childID, ChildProviderData.ChildFields(familyID, name & "x", "03/04/2021"))
         Assert.Contains("The child was successfully updated!", updated)
         Using db As New CAREEntities
             Dim child = db.Children.Single(Function(c) c.ID = childID)
             Assert.Equal(name & "x", child.FirstName)
-            Assert.Equal(#3/4/2021#, child.BirthDate)
+            Assert.Equal(#3/4/2021#, child.BirthDate.Value)
         End Using
     End Sub
 
@@ -52,7 +52,7 @@ Public Class ChildProviderScreenTests
         Site.Post("/CaseManagement/Provider/UpdatePrograms/" & providerID, "assigned_programs", programID.ToString())
         Assert.Contains("value=""" & programID & """ checked=""checked""", Site.GetPage("/CaseManagement/Provider/Programs/" & providerID))
         Using db As New CAREEntities
-            Assert.Equal(12, db.Providers.Single(Function(p) p.ID = providerID).MaximumEnrollment)
+            Assert.Equal(12, db.Providers.Single(Function(p) p.ID = providerID).MaximumEnrollment.Value)
         End Using
     End Sub
 
@@ -68,7 +68,7 @@ Public Class ChildProviderScreenTests
         Using db As New CAREEntities
             Dim schedule = db.Schedules.Single(Function(s) s.ID = scheduleID)
             Assert.Equal(providerID, schedule.ProviderID)
-            Assert.Equal(#1/1/2027#, schedule.StartDate)
+            Assert.Equal(#1/1/2027#, schedule.StartDate.Value)
         End Using
     End Sub
 

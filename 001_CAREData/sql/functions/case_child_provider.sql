@@ -329,3 +329,82 @@ LANGUAGE sql AS $$
                       AND coalesce(o."StartDate", '-infinity') <= coalesce(s."StopDate", 'infinity')
                       AND coalesce(o."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'));
 $$;
+
+-- ScheduleDetailTempRepository.MoveToTemp (the enrollment screen opens on a working copy): the schedule's rows and
+-- their days copied afresh into tmpScheduleDetail / tmpScheduleDetailDay, each remembering its source row.
+CREATE OR REPLACE FUNCTION "TransferScheduleToTemp"("criScheduleID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    DELETE FROM "tmpScheduleDetailDay" dd USING "tmpScheduleDetail" t WHERE dd."ScheduleDetailID" = t."ScheduleDetailID" AND t."ScheduleID" = "criScheduleID";
+    DELETE FROM "tmpScheduleDetail" t WHERE t."ScheduleID" = "criScheduleID";
+    INSERT INTO "tmpScheduleDetail" ("SourceScheduleDetailID", "ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours",
+        "WeeklyHours", "Evening", "Weekend", "RateTypeID", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate",
+        "RateBookDetailID", "FullFeeRateBookDetailID", "ProgramID", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+    SELECT d."ScheduleDetailID", d."ScheduleID", d."PaymentTypeID", d."Variable", d."StartTime", d."StopTime", d."Hours", d."WeeklyHours",
+        d."Evening", d."Weekend", d."RateTypeID", d."FullTimeRate", d."PartTimeRate", d."FullTimeCoPay", d."PartTimeCoPay", d."FullFeeRate",
+        d."RateBookDetailID", d."FullFeeRateBookDetailID", d."ProgramID", d."Breakfast", d."Lunch", d."Snack", d."Dinner", d."FixedFee"
+    FROM "tblScheduleDetail" d WHERE d."ScheduleID" = "criScheduleID" ORDER BY d."ScheduleDetailID";
+    INSERT INTO "tmpScheduleDetailDay" ("SourceScheduleDetailDayID", "ScheduleDetailID", "DayID")
+    SELECT dd."ScheduleDetailDayID", t."ScheduleDetailID", dd."DayID"
+    FROM "tlnkScheduleDetailDay" dd JOIN "tmpScheduleDetail" t ON t."SourceScheduleDetailID" = dd."ScheduleDetailID"
+    WHERE t."ScheduleID" = "criScheduleID";
+$$;
+
+-- ScheduleDetailTempRepository.MoveFromTemp (Save changes): the working copy written back; rows removed from it are
+-- deleted, changed ones updated, new ones added, and each row's days replaced by the copy's.
+CREATE OR REPLACE FUNCTION "spTransferScheduleFromTemp"("criScheduleID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE plpgsql AS $$
+DECLARE
+    t record;
+    newid integer;
+BEGIN
+    DELETE FROM "tlnkScheduleDetailDay" dd USING "tblScheduleDetail" d WHERE dd."ScheduleDetailID" = d."ScheduleDetailID" AND d."ScheduleID" = "criScheduleID";
+    DELETE FROM "tblScheduleDetail" d WHERE d."ScheduleID" = "criScheduleID"
+        AND NOT EXISTS (SELECT 1 FROM "tmpScheduleDetail" x WHERE x."ScheduleID" = "criScheduleID" AND x."SourceScheduleDetailID" = d."ScheduleDetailID");
+    FOR t IN SELECT * FROM "tmpScheduleDetail" x WHERE x."ScheduleID" = "criScheduleID" ORDER BY x."ScheduleDetailID" LOOP
+        IF t."SourceScheduleDetailID" IS NOT NULL AND EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID") THEN
+            UPDATE "tblScheduleDetail" d SET "PaymentTypeID" = t."PaymentTypeID", "Variable" = t."Variable", "StartTime" = t."StartTime",
+                "StopTime" = t."StopTime", "Hours" = t."Hours", "WeeklyHours" = t."WeeklyHours", "Evening" = t."Evening", "Weekend" = t."Weekend",
+                "RateTypeID" = t."RateTypeID", "FullTimeRate" = t."FullTimeRate", "PartTimeRate" = t."PartTimeRate", "FullTimeCoPay" = t."FullTimeCoPay",
+                "PartTimeCoPay" = t."PartTimeCoPay", "FullFeeRate" = t."FullFeeRate", "RateBookDetailID" = t."RateBookDetailID",
+                "FullFeeRateBookDetailID" = t."FullFeeRateBookDetailID", "ProgramID" = t."ProgramID", "Breakfast" = t."Breakfast",
+                "Lunch" = t."Lunch", "Snack" = t."Snack", "Dinner" = t."Dinner", "FixedFee" = t."FixedFee"
+            WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID";
+            newid := t."SourceScheduleDetailID";
+        ELSE
+            INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours", "Evening",
+                "Weekend", "RateTypeID", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID",
+                "FullFeeRateBookDetailID", "ProgramID", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+            VALUES (t."ScheduleID", t."PaymentTypeID", t."Variable", t."StartTime", t."StopTime", t."Hours", t."WeeklyHours", t."Evening",
+                t."Weekend", t."RateTypeID", t."FullTimeRate", t."PartTimeRate", t."FullTimeCoPay", t."PartTimeCoPay", t."FullFeeRate",
+                t."RateBookDetailID", t."FullFeeRateBookDetailID", t."ProgramID", t."Breakfast", t."Lunch", t."Snack", t."Dinner", t."FixedFee")
+            RETURNING "ScheduleDetailID" INTO newid;
+            UPDATE "tmpScheduleDetail" x SET "SourceScheduleDetailID" = newid WHERE x."ScheduleDetailID" = t."ScheduleDetailID";
+        END IF;
+        INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
+        SELECT newid, dd."DayID" FROM "tmpScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = t."ScheduleDetailID";
+    END LOOP;
+    UPDATE "tblSchedule" s SET "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp WHERE s."ScheduleID" = "criScheduleID";
+END
+$$;
+
+-- ScheduleRepository.CalculateEveningWeekendPercentage: two rows, regular (01) then vacation (02): the share of the
+-- weekly hours that are evening or weekend hours, of the schedule's rows (working copy when criTemp).
+CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateEveningWeekend"("criScheduleID" integer DEFAULT NULL,
+    "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL, "criTemp" boolean DEFAULT NULL)
+RETURNS TABLE ("PaymentTypeCode" text, "EveningWeekendPercent" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT x."PaymentTypeID", x."WeeklyHours", x."Evening" OR x."Weekend" AS ew FROM "tblScheduleDetail" x
+        WHERE NOT coalesce("criTemp", false) AND x."ScheduleID" = "criScheduleID"
+        UNION ALL
+        SELECT x."PaymentTypeID", x."WeeklyHours", x."Evening" OR x."Weekend" FROM "tmpScheduleDetail" x
+        WHERE coalesce("criTemp", false) AND x."ScheduleID" = "criScheduleID"
+    )
+    SELECT c.code, coalesce(sum(CASE WHEN d.ew THEN d."WeeklyHours" END) / nullif(sum(d."WeeklyHours"), 0), 0)
+    FROM (VALUES ('01', 1), ('02', 2)) c(code, n)
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeCode" = c.code
+    LEFT JOIN d ON d."PaymentTypeID" = pt."PaymentTypeID"
+    GROUP BY c.code, c.n ORDER BY c.n
+$$;
