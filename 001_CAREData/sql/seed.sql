@@ -465,5 +465,9 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('ChildGetsFamilyCaseNumber', '0'), ('MaximumUnexcusedDays', '0'), ('MaximumBestInterestDays', '0'),
         ('LimitationOnPaymentWhenChildExceedsBIDays', '0'), ('DatePacketGiven', '0'),
         ('ProviderDisableNotificationOfCopyMainAddress', '0'), ('AllowAPIDDuplicate', '0'),
-        ('AllowDupProviderEmail', '0')) v(n, v)
+        ('AllowDupProviderEmail', '0'), ('ProgramSource', '2')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- The payment types that the schedule code names by code: 01 regular, 02 vacation.
+INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
+    SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);

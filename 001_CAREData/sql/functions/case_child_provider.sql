@@ -408,3 +408,92 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN d ON d."PaymentTypeID" = pt."PaymentTypeID"
     GROUP BY c.code, c.n ORDER BY c.n
 $$;
+
+-- ScheduleDetailTempRepository.GetChildProgram: the child-level program of the schedule's child (its default
+-- program; 0 when it has none), for a new schedule row.
+CREATE OR REPLACE FUNCTION "ScheduleDetail_GetProgram"("criScheduleID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT c."DefaultProgramID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+                     WHERE s."ScheduleID" = "criScheduleID"), 0)
+$$;
+
+-- ScheduleDetailTempRepository.AdditionalScheduleDetailData: the schedule's rows of the regular or (criVacation)
+-- vacation payment type, from the working copy when criTemp, with their days, program and rate type by name.
+CREATE OR REPLACE FUNCTION "sfrmScheduleDetail"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criVacation" boolean DEFAULT NULL, "criTemp" boolean DEFAULT NULL, "criView" integer DEFAULT NULL)
+RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ChildID" integer, "ProviderID" integer, "PaymentTypeCode" text,
+    "Days" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "RateType" text,
+    "FullTimeRate" numeric, "PartTimeRate" numeric, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT x."ScheduleDetailID", x."ScheduleID", x."PaymentTypeID", x."StartTime", x."StopTime", x."Hours", x."WeeklyHours",
+               x."RateTypeID", x."FullTimeRate", x."PartTimeRate", x."ProgramID",
+               (SELECT string_agg(to_char(date '2023-01-01' + dd."DayID" - 1, 'Dy'), ' ' ORDER BY dd."DayID") FROM "tlnkScheduleDetailDay" dd
+                WHERE dd."ScheduleDetailID" = x."ScheduleDetailID") AS days
+        FROM "tblScheduleDetail" x WHERE NOT coalesce("criTemp", false) AND x."ScheduleID" = "criScheduleID"
+        UNION ALL
+        SELECT x."ScheduleDetailID", x."ScheduleID", x."PaymentTypeID", x."StartTime", x."StopTime", x."Hours", x."WeeklyHours",
+               x."RateTypeID", x."FullTimeRate", x."PartTimeRate", x."ProgramID",
+               (SELECT string_agg(to_char(date '2023-01-01' + dd."DayID" - 1, 'Dy'), ' ' ORDER BY dd."DayID") FROM "tmpScheduleDetailDay" dd
+                WHERE dd."ScheduleDetailID" = x."ScheduleDetailID")
+        FROM "tmpScheduleDetail" x WHERE coalesce("criTemp", false) AND x."ScheduleID" = "criScheduleID"
+    )
+    SELECT d."ScheduleDetailID", d."ScheduleID", "criChildID", "criProviderID", pt."PaymentTypeCode", d.days, d."StartTime", d."StopTime",
+           d."Hours", d."WeeklyHours", rt."RateType", d."FullTimeRate", d."PartTimeRate", p."ProgramName"
+    FROM d JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID" LEFT JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
+    WHERE pt."PaymentTypeCode" = CASE WHEN coalesce("criVacation", false) THEN '02' ELSE '01' END
+    ORDER BY d."ScheduleDetailID"
+$$;
+
+-- ScheduleDetailValidator (Save changes on the enrollment screen): the schedule's row, with PrivateFullFee 1 when its
+-- working-copy rows carry only full-fee rates (no subsidized full- or part-time rate), so the care-time rate check
+-- does not apply.
+CREATE OR REPLACE FUNCTION "sfrmScheduleDetail_ScheduleData"("criScheduleID" integer DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp,
+    "PrivateFullFee" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", s."ChildID", s."ProviderID", s."StartDate", s."StopDate",
+           CASE WHEN EXISTS (SELECT 1 FROM "tmpScheduleDetail" t WHERE t."ScheduleID" = s."ScheduleID")
+                 AND NOT EXISTS (SELECT 1 FROM "tmpScheduleDetail" t WHERE t."ScheduleID" = s."ScheduleID"
+                                 AND (coalesce(t."FullTimeRate", 0) <> 0 OR coalesce(t."PartTimeRate", 0) <> 0 OR t."FullFeeRate" IS NULL))
+                THEN 1 ELSE 0 END
+    FROM "tblSchedule" s WHERE s."ScheduleID" = "criScheduleID"
+$$;
+
+-- ScheduleDetailValidator.checkFTPT: the working-copy rows of the schedule that have no rate for their care time
+-- (no full-time nor part-time rate), with their payment type, rate type, care time, days and times.
+CREATE OR REPLACE FUNCTION "spValidateCareTime"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criUseCurrentDate" boolean DEFAULT NULL)
+RETURNS TABLE ("PaymentType" text, "RateType" text, "CareTime" text, "ScheduleDays" text, "ScheduleTime" text)
+LANGUAGE sql STABLE AS $$
+    SELECT pt."PaymentType", rt."RateType", ct."CareTime",
+           (SELECT string_agg(to_char(date '2023-01-01' + dd."DayID" - 1, 'Dy'), ' ' ORDER BY dd."DayID") FROM "tmpScheduleDetailDay" dd
+            WHERE dd."ScheduleDetailID" = t."ScheduleDetailID"),
+           concat_ws(' - ', to_char(t."StartTime", 'FMHH12:MI AM'), to_char(t."StopTime", 'FMHH12:MI AM'))
+    FROM "tmpScheduleDetail" t
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID" LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = t."RateTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON coalesce(t."WeeklyHours", t."Hours") BETWEEN coalesce(ct."HoursStart", 0) AND coalesce(ct."HoursStop", 999)
+    WHERE t."ScheduleID" = "criScheduleID" AND NOT t."FixedFee" AND coalesce(t."FullTimeRate", 0) = 0 AND coalesce(t."PartTimeRate", 0) = 0
+    ORDER BY t."ScheduleDetailID"
+$$;
+
+-- ScheduleDetailValidator.checkMaxHours: the working-copy rows of the payment type whose daily (weekly) hours are
+-- above criMaxHours; their count is the result.
+CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerDay"("criScheduleID" integer DEFAULT NULL, "criMaxHours" numeric DEFAULT NULL,
+    "PaymentTypeCode" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."Hours" > "criMaxHours"
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerWeek"("criScheduleID" integer DEFAULT NULL, "criMaxHours" numeric DEFAULT NULL,
+    "PaymentTypeCode" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
+$$;

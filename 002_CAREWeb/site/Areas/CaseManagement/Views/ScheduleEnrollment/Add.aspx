@@ -1,12 +1,12 @@
 <%@ Page Title="New schedule row" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.ScheduleDetailTemp)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
-<%-- ScheduleEnrollmentController.Create is a GET: the row's fields (its BindModel list) go in the query string. --%>
+<%-- The row's fields, as ScheduleEnrollmentController.BindModel binds them. --%>
 <h2>New schedule row (schedule <%= ViewData("parentId") %>, payment type <%= ViewData("PaymentTypeCode") %>)</h2>
 <% If ViewData("ValidationErrors") IsNot Nothing Then %>
 <ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
 <% End If %>
 <% Dim V = Function(n As String) GetType(CAREData.ScheduleDetailTemp).GetProperty(n).GetValue(Model, Nothing) %>
-<form method="get" action="<%= Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0), .action = "Create", .paymentTypeCode = ViewData("PaymentTypeCode")}) %>">
+<form method="post" action="<%= Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0), .action = "Create", .paymentTypeCode = ViewData("PaymentTypeCode")}) %>">
 <%= Html.Hidden("ScheduleID", ViewData("parentId")) %>
 <table>
 <% For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
