@@ -72,6 +72,58 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' J072 and the rules its rows rest on: a weekly row added to the schedule's working copy is saved; its rate is
+    ''' checked against the regional market rate (RMR) and its days against the provider's hours.
+    ''' </summary>
+    <Fact>
+    Public Sub WeeklyRowIsSavedAndCheckedAgainstTheRMRAndTheProviderHours()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Dim rateTypeID, regularID, providerTypeID As Integer
+        Using db As New CAREEntities
+            Dim rateType As New RateType With {.Name = "Weekly " & TestData.UniqueText()}
+            Dim description As New RMRDescription With {.Name = "County " & TestData.UniqueText()}
+            Dim bracket As New AgeBracket With {.Name = "0-13", .MinAge = 0, .MaxAge = 13}
+            Dim careTime As New CareTime With {.Name = "Full time", .Code = "F", .HoursStart = 30, .HoursStop = 60}
+            db.RateTypes.AddObject(rateType)
+            db.RMRDescriptions.AddObject(description)
+            db.AgeBrackets.AddObject(bracket)
+            db.CareTimes.AddObject(careTime)
+            db.SaveChanges()
+            Dim provider = db.Providers.Single(Function(p) p.ID = providerID)
+            provider.RMRDescriptionID = description.ID
+            providerTypeID = provider.ProviderTypeID.Value
+            db.RegionalMarketRates.AddObject(New RegionalMarketRate With {.RMRDescriptionID = description.ID, .EffectiveDate = #1/1/2026#,
+                .ProviderTypeID = providerTypeID, .AgeBracketID = bracket.ID, .CareTimeID = careTime.ID, .RateTypeID = rateType.ID, .Rate = 250})
+            db.SaveChanges()
+            rateTypeID = rateType.ID
+            regularID = db.PaymentTypes.Single(Function(t) t.Code = "01").ID
+        End Using
+
+        Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
+        Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
+        Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
+                  "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+        Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
+        Using db As New CAREEntities
+            Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)
+        End Using
+
+        Dim rmr = Site.GetPage("/CaseManagement/Schedule/ValidateRMRBySchedule?ScheduleId=" & scheduleID & "&ChildID=" & childID & "&ProviderID=" & providerID &
+                               "&ProviderTypeID=" & providerTypeID & "&StartDate=01/01/2027&StopDate=06/30/2027&UseCurrentDate=false")
+        Assert.Contains("rate of $300.00 is above the RMR of $250.00.", rmr)
+
+        Dim hours = "/CaseManagement/Schedule/ValidateProviderHours?scheduleID=" & scheduleID
+        Assert.Contains("Regular Monday 8:00 AM - 5:00 PM: Provider does not offer care", Site.GetPage(hours))
+        Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursMonday", "True", "HoursTuesday", "True",
+                  "HoursFrom", "01/01/1900 07:00", "HoursTo", "01/01/1900 18:00")
+        Assert.Contains("""isValid"":true", Site.GetPage(hours))
+        Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
+        Assert.Contains("""isValid"":false", Site.GetPage(hours))
+    End Sub
+
     ''' <summary>The maximum-enrollment check: a provider full with other children's current schedules is reported.</summary>
     <Fact>
     Public Sub MaximumEnrollmentCheckReportsAFullProvider()

@@ -159,7 +159,7 @@ $$;
 -- effect on the schedule's date (today with criUseCurrentDate) for the provider's RMR description, the provider
 -- type, the child's age bracket on that date, the row's care time (its weekly hours, else its hours, within the care
 -- time's range) and rate type, times the RMR multiplier in effect for the description (1 when none applies).
--- The row's rate is its full-time rate for a full-time care time, else its part-time rate.
+-- The row's rate is its part-time rate for a part-time care time, else its full-time rate.
 CREATE OR REPLACE FUNCTION "Schedule_ValidateRMR"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
     "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
@@ -188,7 +188,7 @@ LANGUAGE sql STABLE AS $$
         FROM "tmpScheduleDetail" x WHERE coalesce("criTemp", false) AND x."ScheduleID" = "criScheduleID"
     ), r AS (
         SELECT d.*, a.*, ab."AgeBracketId", ab."AgeBracket" AS abname, ct."CareTimeID", ct."CareTime" AS ctname, ct."CareTimeCode" AS ctcode,
-               CASE WHEN ct."CareTime" ILIKE 'full%' OR ct."CareTimeCode" ILIKE 'F%' THEN d."FullTimeRate" ELSE d."PartTimeRate" END AS rate,
+               CASE WHEN ct."CareTime" ILIKE 'part%' OR ct."CareTimeCode" ILIKE 'P%' THEN d."PartTimeRate" ELSE coalesce(d."FullTimeRate", d."PartTimeRate") END AS rate,
                (SELECT m FROM "tlkpRegionalMarketRate" m
                 WHERE m."RMRDescriptionID" = a.descid AND m."ProviderTypeID" = a.ptid AND m."AgeBracketID" = ab."AgeBracketId"
                   AND m."CareTimeID" = ct."CareTimeID" AND m."RateTypeID" = d."RateTypeID" AND m."EffectiveDate" <= a.eff
@@ -202,9 +202,10 @@ LANGUAGE sql STABLE AS $$
         LEFT JOIN "tlkpCareTime" ct ON coalesce(d."WeeklyHours", d."Hours") >= coalesce(ct."HoursStart", 0)
                                    AND coalesce(d."WeeklyHours", d."Hours") <= coalesce(ct."HoursStop", 999)
     )
-    SELECT t."ProviderType", r.abname, pt."PaymentType", r.ctname, rt."RateType", (r.rmr)."EffectiveDate", de."RMRDescription",
+    SELECT coalesce(t."ProviderType", ''), coalesce(r.abname, ''), coalesce(pt."PaymentType", ''), coalesce(r.ctname, ''),
+           coalesce(rt."RateType", ''), (r.rmr)."EffectiveDate", coalesce(de."RMRDescription", ''),
            r."ScheduleDetailID", r."ScheduleID", r.ptid, r."PaymentTypeID", r."StartTime", r."StopTime", r."Hours", r."WeeklyHours",
-           r."RateTypeID", r.ctcode, r.rate, r.descid, r.eff, (r.mult)."EffectiveDate", coalesce((r.mult)."Multiplier", 1),
+           r."RateTypeID", coalesce(r.ctcode, ''), r.rate, r.descid, r.eff, (r.mult)."EffectiveDate", coalesce((r.mult)."Multiplier", 1),
            (r.rmr)."Rate", (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1),
            coalesce(r.rate > (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1), false)
     FROM r LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = r.ptid

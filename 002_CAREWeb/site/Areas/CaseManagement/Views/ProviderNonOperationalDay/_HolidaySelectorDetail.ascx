@@ -1,0 +1,7 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%= Html.Hidden("Year", ViewData("Year")) %>
+<ul>
+<% For Each h In If(ViewData("HolidayList"), New List(Of CAREData.FederalHolidays)) %>
+<li><input type="checkbox" name="Dates" value="<%= If(h.Date.HasValue, h.Date.Value.ToString("MM/dd/yyyy"), "") %>" /> <%= Html.Encode(h.Name) %> <%= If(h.Date.HasValue, h.Date.Value.ToString("MM/dd/yyyy"), "") %></li>
+<% Next %>
+</ul>
