@@ -471,3 +471,6 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
     SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);
+-- The relationship that the child's emergency contacts give the family's parents (code 01).
+INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
+    SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');

@@ -498,3 +498,65 @@ LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
     WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
 $$;
+
+-- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's
+-- family's parents as contacts (ContactTypeID 1 primary, 2 secondary), with their phones.
+CREATE OR REPLACE FUNCTION "ChildEmergencyContact_lstContact"("criChildID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "Name" text, "ContactTypeID" smallint, "ContactInfoTypeID" integer, "HomePhoneNumber" text,
+    "HomePhoneAddSMS" smallint, "WorkPhoneNumber" text, "Extension" text, "WorkPhoneAddSMS" smallint, "CellPHoneNumber" text,
+    "CellPhoneAddSMS" smallint)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName"), 1::smallint, 1, f."PrimaryHomePhone", 0::smallint,
+           f."PrimaryWorkPhone", f."PrimaryWorkPhoneExtension", 0::smallint, f."PrimaryCellPhone", f."PrimaryAddSMS"::int::smallint
+    FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID" WHERE c."ChildID" = "criChildID"
+    UNION ALL
+    SELECT f."FamilyID", concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), 2::smallint, 1, f."SecondaryHomePhone", 0::smallint,
+           f."SecondaryWorkPhone", f."SecondaryWorkPhoneExtension", 0::smallint, f."SecondaryCellPhone", f."SecondaryAddSMS"::int::smallint
+    FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    WHERE c."ChildID" = "criChildID" AND coalesce(f."SecondaryFirstName", f."SecondaryLastName") IS NOT NULL
+$$;
+
+-- ChildProgramScheduleRepository.List / Find (listed for utilities; the child's program tab needs them): the
+-- child's schedules with their program (criChildID is the child for List and the schedule for Find; on
+-- criEffectiveDate only the schedules in effect then), newest first.
+CREATE OR REPLACE FUNCTION "ChildProgramSchedules"("criChildID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "DisplayID" integer, "ProviderName" text, "ProviderNameDisplay" text, "StartDate" timestamp,
+    "StopDate" timestamp, "StartDateFormatted" text, "StopDateFormatted" text, "WeeklyHours" text, "PaymentType" text,
+    "ProgramID" integer, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", s."ScheduleID", p."ProviderName", p."ProviderID" || ' ' || coalesce(p."ProviderName", ''), s."StartDate", s."StopDate",
+           to_char(s."StartDate", 'MM/DD/YYYY'), to_char(s."StopDate", 'MM/DD/YYYY'), coalesce(s."WeeklyHoursRegular", 0)::text, pt."PaymentType",
+           d."ProgramID", pr."ProgramName"
+    FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL (SELECT x."ProgramID", x."PaymentTypeID" FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID"
+                       ORDER BY x."ScheduleDetailID" LIMIT 1) d ON true
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = d."ProgramID" LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    WHERE (s."ChildID" = "criChildID" OR s."ScheduleID" = "criChildID")
+      AND ("criEffectiveDate" IS NULL OR (coalesce(s."StartDate", '-infinity') <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate"))
+    ORDER BY s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC
+$$;
+
+-- ChildController.Payments: the child's payments (tblProviderPaymentQueue) by program, provider, voucher month
+-- (submission) and service month, totalled.
+CREATE OR REPLACE FUNCTION "ChildPayments"("criChildID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProviderID" integer, "VoucherMonth" integer, "VoucherYear" integer, "ServiceMonth" integer,
+    "ServiceYear" integer, "Total" numeric, "ProgramName" text, "ProviderName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT q."ProgramID", q."ProviderID", extract(month FROM q."QueueSubmissionDate")::int, extract(year FROM q."QueueSubmissionDate")::int,
+           extract(month FROM q."StartDate")::int, extract(year FROM q."StartDate")::int, sum(q."Total"), pr."ProgramName", p."ProviderName"
+    FROM "tblProviderPaymentQueue" q LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID" LEFT JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    WHERE q."ChildID" = "criChildID" AND ("criEffectiveDate" IS NULL OR q."StartDate" <= "criEffectiveDate")
+    GROUP BY 1, 2, 3, 4, 5, 6, pr."ProgramName", p."ProviderName"
+    ORDER BY 6 DESC, 5 DESC, 4 DESC, 3 DESC
+$$;
+
+-- ChildTransferRepository.Create (listed for utilities; the child's transfer tab needs it): the child moves to
+-- family criFamilyIDTo, recorded in tblChildTransfer with the family it came from.
+CREATE OR REPLACE FUNCTION "ChildTransfer"("criChildID" integer DEFAULT NULL, "criFamilyIDTo" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tblChildTransfer" ("ChildID", "FamilyIDFrom", "FamilyIDTo", "TransferDate", "UserID")
+    SELECT c."ChildID", c."FamilyID", "criFamilyIDTo", localtimestamp, "criUserID" FROM "tblChild" c WHERE c."ChildID" = "criChildID";
+    UPDATE "tblChild" c SET "FamilyID" = "criFamilyIDTo", "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
+    WHERE c."ChildID" = "criChildID";
+$$;

@@ -1,5 +1,5 @@
 <%@ Page Title="Child Absences" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Child)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Child", Model) %>
-<% Html.RenderAction("List", "ChildAbsence", New With {.childID = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildAbsence", New With {.childID = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildAbsence", New With {.childID = Model.ID}) %>
 </asp:Content>

@@ -4,5 +4,5 @@
 <form method="post" action="<%= Url.Action("UpdateEmergencyContactInfo", "Child", New With {.id = Model.ID}) %>">
 PhysicianName <%= Html.TextBox("PhysicianName", Model.PhysicianName) %> PhysicianPhoneNumber <%= Html.TextBox("PhysicianPhoneNumber", Model.PhysicianPhoneNumber) %>
 <input type="submit" value="Save" /></form>
-<% Html.RenderAction("List", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>
 </asp:Content>

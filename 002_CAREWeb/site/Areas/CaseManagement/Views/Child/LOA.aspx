@@ -1,5 +1,5 @@
 <%@ Page Title="Child LOA" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Child)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Child", Model) %>
-<% Html.RenderAction("List", "ChildLOA", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildLOA", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildLOA", New With {.parentId = Model.ID}) %>
 </asp:Content>

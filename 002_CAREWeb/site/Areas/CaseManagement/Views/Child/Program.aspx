@@ -2,6 +2,6 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Child", Model) %>
 <p>Program source: <%= ViewData("ProgramLevel") %></p>
-<% Html.RenderAction("List", "ChildProgram", New With {.parentId = Model.ID}) %>
-<% Html.RenderAction("List", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildProgram", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildProgram", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>
 </asp:Content>

@@ -1,5 +1,5 @@
 <%@ Page Title="Child Transfer" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Child)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Child", Model) %>
-<% Html.RenderAction("List", "ChildTransfer", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ChildTransfer", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildTransfer", New With {.parentId = Model.ID}) %>
 </asp:Content>

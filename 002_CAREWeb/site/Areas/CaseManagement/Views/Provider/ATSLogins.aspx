@@ -1,5 +1,5 @@
 <%@ Page Title="Provider ATSLogins" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<% Html.RenderAction("List", "ProviderATSLogin", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderATSLogin", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderATSLogin", New With {.parentId = Model.ID}) %>
 </asp:Content>

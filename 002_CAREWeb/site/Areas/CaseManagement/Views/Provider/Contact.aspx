@@ -1,5 +1,5 @@
 <%@ Page Title="Provider Contact" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<% Html.RenderAction("List", "ProviderContact", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderContact", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderContact", New With {.parentId = Model.ID}) %>
 </asp:Content>

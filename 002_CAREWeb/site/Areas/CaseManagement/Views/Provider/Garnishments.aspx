@@ -1,5 +1,5 @@
 <%@ Page Title="Provider Garnishments" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<% Html.RenderAction("List", "ProviderGarnishments", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderGarnishments", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderGarnishments", New With {.parentId = Model.ID}) %>
 </asp:Content>

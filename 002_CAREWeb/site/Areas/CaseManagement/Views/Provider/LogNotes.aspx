@@ -1,5 +1,5 @@
 <%@ Page Title="Provider LogNotes" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<% Html.RenderAction("List", "ProviderLogNotes", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderLogNotes", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderLogNotes", New With {.parentId = Model.ID}) %>
 </asp:Content>

@@ -1,5 +1,5 @@
 <%@ Page Title="Provider Status" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<% Html.RenderAction("List", "ProviderStatusEntry", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderStatusEntry", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderStatusEntry", New With {.parentId = Model.ID}) %>
 </asp:Content>
