@@ -560,3 +560,58 @@ LANGUAGE sql AS $$
     UPDATE "tblChild" c SET "FamilyID" = "criFamilyIDTo", "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
     WHERE c."ChildID" = "criChildID";
 $$;
+
+-- ScheduleFixedFeeController (listed for utilities; the schedule's fixed-fee tab needs it): the programs of the
+-- schedule's rows, to charge a fixed fee under.
+CREATE OR REPLACE FUNCTION "Schedule_subFixedFee_Program"("criScheduleID" integer DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProgramID", p."ProgramName" FROM "tblScheduleDetail" d JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
+    WHERE d."ScheduleID" = "criScheduleID" ORDER BY p."ProgramName"
+$$;
+
+-- ScheduleNOACertificateRepository.Create (listed for utilities; the schedule's certificate tab needs it): a
+-- certificate with a copy of the schedule as it stands (and, with criIncludeAllChildren, of the schedules of the
+-- child's brothers and sisters with the same provider in effect then); its ID.
+CREATE OR REPLACE FUNCTION "InsertCertificate"("criScheduleID" integer DEFAULT NULL, "criCreationDate" timestamp DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criRequireActiveSchedule" boolean DEFAULT NULL, "criNotes" text DEFAULT NULL,
+    "criTypeID" smallint DEFAULT NULL, "criPrintAddress" smallint DEFAULT NULL, "criSpanish" boolean DEFAULT NULL,
+    "criAmendment" boolean DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    newid integer;
+BEGIN
+    INSERT INTO "tcertCertificate" ("CreationDate", "EffectiveDate", "RequireActiveSchedule", "Notes", "Type", "PrintAddress", "Spanish",
+        "Amendment", "UserID", "IncludeAllChildren")
+    VALUES (coalesce("criCreationDate", localtimestamp), coalesce("criEffectiveDate", current_date), coalesce("criRequireActiveSchedule", false),
+        "criNotes", coalesce("criTypeID", 0), coalesce("criPrintAddress", 0), "criSpanish", "criAmendment", "criUserID",
+        coalesce("criIncludeAllChildren", false))
+    RETURNING "CertificateID" INTO newid;
+    INSERT INTO "tcertSchedule" ("CertificateID", "ScheduleID", "ChildID", "ProviderID", "StartDate", "StopDate", "WeeklyHoursRegular",
+        "WeeklyHoursVacation", "DateEntered", "PrimaryProvider", "IncludeInProjection", "PayFamily", "Related", "SiblingDiscount", "PayActual",
+        "PayEnrolled", "Premium", "SpecialNeedsRMRMultiplier")
+    SELECT newid, s."ScheduleID", s."ChildID", s."ProviderID", s."StartDate", s."StopDate", s."WeeklyHoursRegular", s."WeeklyHoursVacation",
+        localtimestamp, s."PrimaryProvider", s."IncludeInProjection", s."PayFamily", s."Related", s."SiblingDiscount", s."PayActual",
+        s."PayEnrolled", s."Premium", s."SpecialNeedsRMRMultiplier"
+    FROM "tblSchedule" s JOIN "tblSchedule" me ON me."ScheduleID" = "criScheduleID"
+    WHERE s."ScheduleID" = me."ScheduleID"
+       OR (coalesce("criIncludeAllChildren", false) AND s."ProviderID" = me."ProviderID"
+           AND s."ChildID" IN (SELECT sib."ChildID" FROM "tblChild" c JOIN "tblChild" sib ON sib."FamilyID" = c."FamilyID" WHERE c."ChildID" = me."ChildID")
+           AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", current_date)
+           AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date));
+    RETURN newid;
+END
+$$;
+
+-- ScheduleNOACertificateRepository.RequiredDocuments: the provider documents the certificate asks for
+-- (tlnkProviderNOARequiredDocument) when criAssigned is 1, else the others, by name.
+CREATE OR REPLACE FUNCTION "ScheduleProviderRequestDocumentation_RequiredDocuments"("criCertificateID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocumentID", d."ProviderRequiredDocumentCode", d."ProviderRequiredDocument", d."PortalCode"
+    FROM "tlkpProviderRequiredDocument" d
+    WHERE EXISTS (SELECT 1 FROM "tlnkProviderNOARequiredDocument" l WHERE l."CertificateID" = "criCertificateID"
+                  AND l."ProviderRequiredDocumentID" = d."ProviderRequiredDocumentID") = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ProviderRequiredDocument"
+$$;
