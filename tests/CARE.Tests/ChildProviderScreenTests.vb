@@ -124,6 +124,73 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""isValid"":false", Site.GetPage(hours))
     End Sub
 
+    ''' <summary>
+    ''' The sub-screens of the child (J004, J006, J007, J014), the provider (J051, J059, J062, J064, J068) and the
+    ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
+    ''' </summary>
+    <Theory>
+    <InlineData("/CaseManagement/ChildLOA/Add?parentId={c}", "Child/LOA/{c}", "ChildID={c}|StartDate=01/01/2027|StopDate=01/10/2027|Memo={u}")>
+    <InlineData("/CaseManagement/Child/{c}/NoCareReason/Add", "Child/NoCareReason/{c}", "ChildID={c}|StartDate=01/01/2027|Memo={u}")>
+    <InlineData("/CaseManagement/Child/{c}/Status/Add", "Child/Status/{c}", "ChildID={c}|StatusStartDate=01/01/2027|StatusMemo={u}")>
+    <InlineData("/CaseManagement/ChildEmergencyContact/Add?parentId={c}", "Child/EmergencyContactInfo/{c}", "ChildID={c}|Name={u}|PhoneNumber=5551112222")>
+    <InlineData("/CaseManagement/Provider/{p}/Classroom/Add", "Provider/Classroom/{p}", "ProviderID={p}|Name={u}|MaximumEnrollment=10")>
+    <InlineData("/CaseManagement/Provider/{p}/GAIN/Add", "Provider/GAIN/{p}", "ProviderID={p}|GAINNumber={u}")>
+    <InlineData("/CaseManagement/Provider/{p}/Status/Add", "Provider/Status/{p}", "ProviderID={p}|StatusStartDate=01/01/2027|StatusMemo={u}")>
+    <InlineData("/CaseManagement/Provider/{p}/LogNotes/Add", "Provider/LogNotes/{p}", "ProviderID={p}|LogDate=01/01/2027|LogNotes={u}")>
+    <InlineData("/CaseManagement/ProviderPaymentAlert/Add?parentId={p}", "Provider/PaymentAlert/{p}", "ProviderID={p}|StartDate=01/01/2027|Description={u}")>
+    <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}")>
+    Public Sub SubScreenAddsARowThatItsTabLists(addPath As String, tab As String, fields As String)
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Dim unique = "Row" & TestData.UniqueText()
+        Dim fill = Function(text As String) text.Replace("{c}", childID.ToString()).Replace("{p}", providerID.ToString()).Replace("{s}", scheduleID.ToString()).Replace("{u}", unique)
+        Dim form = Site.GetPage(fill(addPath))
+        Dim action = Net.WebUtility.HtmlDecode(Regex.Match(form, "<form method=""post"" action=""([^""]+)"">").Groups(1).Value)
+        Assert.NotEqual("", action)
+        Site.Post(action, fill(fields).Split("|"c).SelectMany(Function(f) f.Split({"="c}, 2)).ToArray())
+        Assert.Contains(unique, Site.GetPage("/CaseManagement/" & fill(tab)))
+    End Sub
+
+    ''' <summary>J002's check: best-interest absence days are counted in the fiscal year against the maximum option.</summary>
+    <Fact>
+    Public Sub AbsenceValidationCountsBestInterestDaysAgainstTheMaximum()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim typeID As Integer
+        Using db As New CAREEntities
+            Dim type As New AbsenceType With {.Name = "Best interest " & TestData.UniqueText(), .Code = "BI", .Excused = True}
+            db.AbsenceTypes.AddObject(type)
+            db.SaveChanges()
+            typeID = type.ID
+        End Using
+        Site.Post("/CaseManagement/Child/" & childID & "/Absences/Create", "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
+        Using db As New CAREEntities
+            Assert.Equal(1, db.ChildAbsences.Count(Function(a) a.ChildID = childID))
+        End Using
+        Dim check = Function(stopDate As String) Site.Post("/CaseManagement/Child/" & childID & "/Absences/ValidateAbsence", "ID", "0", "ChildID", childID.ToString(),
+                                                          "AbsenceTypeID", typeID.ToString(), "StartDate", "01/06/2027", "StopDate", stopDate)
+        ChildProviderData.WithOption("MaximumBestInterestDays", "3",
+            Sub()
+                Assert.Contains("""IsValidBestInterest"":""True""", check("01/06/2027"))
+                Assert.Contains("""IsValidBestInterest"":""False""", check("01/07/2027"))
+            End Sub)
+    End Sub
+
+    ''' <summary>J063's check: paid non-operational days in the projection year beyond the maximum are refused by date.</summary>
+    <Fact>
+    Public Sub NonOperationalDaysBeyondTheLimitAreRefused()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim check = "/CaseManagement/Provider/" & providerID & "/NonOperationalDays/ValidateHolidaysExceedNonOpDaysLimit?ProviderID=" & providerID & "&nonOpDates="
+        ChildProviderData.WithOption("MaximumProviderNonOPDays", "1",
+            Sub() ChildProviderData.WithOption("LimitationOnOnOpDaysWhenExceedMax", "1",
+                Sub()
+                    Assert.Contains("""result"":1", Site.GetPage(check & "08/03/2026"))
+                    Dim refused = Site.GetPage(check & "08/03/2026,08/04/2026")
+                    Assert.Contains("""result"":0", refused)
+                    Assert.Contains("Day(s) 08/04/2026 will not be saved.", refused)
+                End Sub))
+    End Sub
+
     ''' <summary>The maximum-enrollment check: a provider full with other children's current schedules is reported.</summary>
     <Fact>
     Public Sub MaximumEnrollmentCheckReportsAFullProvider()
@@ -195,4 +262,27 @@ Friend Module ChildProviderData
                              "IncludeInProjection", "true", "IncludeInFamilyFee", "true", "UpdateChildEnrolledDate", "0")
         Return CInt(Regex.Match(page, "<h2>Schedule (\d+): child " & childID).Groups(1).Value)
     End Function
+    ''' <summary>Runs the check with the system option set to the value, then puts the option back as it was.</summary>
+    Sub WithOption(name As String, value As String, check As Action)
+        Dim before As String = Nothing
+        Using db As New CAREEntities
+            Dim opt = db.SystemOptions.FirstOrDefault(Function(o) o.Name = name)
+            If opt Is Nothing Then
+                db.SystemOptions.AddObject(New SystemOption With {.Name = name, .Value = value})
+            Else
+                before = opt.Value
+                opt.Value = value
+            End If
+            db.SaveChanges()
+        End Using
+        Try
+            check()
+        Finally
+            Using db As New CAREEntities
+                Dim opt = db.SystemOptions.First(Function(o) o.Name = name)
+                If before Is Nothing Then db.SystemOptions.DeleteObject(opt) Else opt.Value = before
+                db.SaveChanges()
+            End Using
+        End Try
+    End Sub
 End Module

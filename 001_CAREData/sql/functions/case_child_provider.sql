@@ -615,3 +615,137 @@ LANGUAGE sql STABLE AS $$
                   AND l."ProviderRequiredDocumentID" = d."ProviderRequiredDocumentID") = (coalesce("criAssigned", 0) = 1)
     ORDER BY d."ProviderRequiredDocument"
 $$;
+
+-- ChildAbsenceRepository.CountAbsences (the absences tab's counts): the child's days of absence in the fiscal
+-- year (from 1 July) of today: excused and unexcused types, best-interest (BI) and unexcused-paid (UP) days.
+CREATE OR REPLACE FUNCTION "sfrmChild_AbsenceCount"("criChildID" integer DEFAULT NULL)
+RETURNS TABLE ("Excused" integer, "Unexcused" integer, "BestInterest" integer, "UnexcusedPaid" integer)
+LANGUAGE sql STABLE AS $$
+    WITH days AS (
+        SELECT DISTINCT g.d::date AS d, t."Excused", trim(t."AbsenceTypeCode") AS code FROM "tblChildAbsence" ab
+        JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = ab."AbsenceTypeID"
+        CROSS JOIN LATERAL generate_series(ab."AbsenceStartDate"::date, ab."AbsenceStopDate"::date, interval '1 day') g(d)
+        WHERE ab."ChildID" = "criChildID"
+          AND g.d >= make_date(extract(year FROM current_date - interval '6 months')::integer, 7, 1)
+    )
+    SELECT count(*) FILTER (WHERE "Excused")::int, count(*) FILTER (WHERE NOT "Excused")::int,
+           count(*) FILTER (WHERE code = 'BI')::int, count(*) FILTER (WHERE code = 'UP')::int
+    FROM days
+$$;
+
+-- ChildAbsenceRepository.ValidateBestInterest (listed for payment; the absence screen's check needs it): the days
+-- of best-interest absence (types coded BI) the child has in the fiscal year (from 1 July) of the start date,
+-- leaving out the absence being edited, with the new absence's days added when it is of such a type.
+CREATE OR REPLACE FUNCTION "ChildAbsence_ValidateBestInterest"("criChildAbsenceID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criAbsenceTypeID" integer DEFAULT NULL)
+RETURNS TABLE ("Total" integer)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (
+        SELECT make_date(extract(year FROM "criStartDate" - interval '6 months')::integer, 7, 1) AS first
+    ), days AS (
+        SELECT g.d::date AS d FROM "tblChildAbsence" ab
+        JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = ab."AbsenceTypeID" AND trim(t."AbsenceTypeCode") = 'BI'
+        CROSS JOIN LATERAL generate_series(ab."AbsenceStartDate"::date, ab."AbsenceStopDate"::date, interval '1 day') g(d)
+        WHERE ab."ChildID" = "criChildID" AND ab."ChildAbsenceID" IS DISTINCT FROM "criChildAbsenceID"
+        UNION
+        SELECT g.d::date FROM "tlkpAbsenceType" t
+        CROSS JOIN generate_series("criStartDate"::date, "criStopDate"::date, interval '1 day') g(d)
+        WHERE t."AbsenceTypeID" = "criAbsenceTypeID" AND trim(t."AbsenceTypeCode") = 'BI'
+    )
+    SELECT count(*)::integer FROM days, fy WHERE days.d >= fy.first AND days.d < fy.first + interval '1 year'
+$$;
+
+-- ChildProgramScheduleRepository.UpdateDefaultProgram: the child's default program.
+CREATE OR REPLACE FUNCTION "Child_DefaultProgram"("criChildID" integer DEFAULT NULL, "criDefaultProgramID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tblChild" c SET "DefaultProgramID" = nullif("criDefaultProgramID", 0), "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
+    WHERE c."ChildID" = "criChildID"
+$$;
+
+-- ChildEmergencyContactRepository.CopyToAllChildren: the child's emergency contacts copied to each child of the
+-- comma-separated criIDList that has no contact of that name and number yet.
+CREATE OR REPLACE FUNCTION "ChildEmergencyContact_CopyContacts"("criChildID" integer DEFAULT NULL, "criIDList" text DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tlnkChildEmergencyContact" ("ChildID", "CommTypeID", "PhoneNumber", "Extension", "AddSMS", "ContactName", "ContactInfoTypeID",
+        "Address", "City", "State", "ZipCode", "RelationshipID", "HomePhoneNumber", "CellPhoneNumber", "CellPhoneAddSMS", "HomePhoneAddSMS",
+        "Relationship", "EntryDate")
+    SELECT t.id, e."CommTypeID", e."PhoneNumber", e."Extension", e."AddSMS", e."ContactName", e."ContactInfoTypeID", e."Address", e."City",
+        e."State", e."ZipCode", e."RelationshipID", e."HomePhoneNumber", e."CellPhoneNumber", e."CellPhoneAddSMS", e."HomePhoneAddSMS",
+        e."Relationship", localtimestamp
+    FROM "tlnkChildEmergencyContact" e
+    CROSS JOIN (SELECT DISTINCT trim(x)::integer AS id FROM unnest(string_to_array("criIDList", ',')) x WHERE trim(x) ~ '^\d+$') t
+    WHERE e."ChildID" = "criChildID" AND t.id <> "criChildID"
+      AND NOT EXISTS (SELECT 1 FROM "tlnkChildEmergencyContact" o WHERE o."ChildID" = t.id
+                      AND o."ContactName" IS NOT DISTINCT FROM e."ContactName" AND o."PhoneNumber" IS NOT DISTINCT FROM e."PhoneNumber")
+$$;
+
+-- ProviderNonOperationalDayRepository.CopyHolidays: the agency's holidays between the dates become the provider's
+-- (classroom's) non-operational days, paid or not, where the provider has none on that day yet.
+CREATE OR REPLACE FUNCTION "CopyHolidaysToProviderNonOperationalDays"("criProviderID" integer DEFAULT NULL, "criHolidayFrom" timestamp DEFAULT NULL,
+    "criHolidayTo" timestamp DEFAULT NULL, "criClassroomID" integer DEFAULT NULL, "criPay" boolean DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tlnkProviderNonOperationalDays" ("ProviderID", "ClassroomID", "NonOperationalDate", "NonOperationalPay", "Description", "EntryDate")
+    SELECT "criProviderID", nullif("criClassroomID", 0), h."HolidayDate", coalesce("criPay", false), h."Holiday", localtimestamp
+    FROM "tlkpHoliday" h
+    WHERE h."HolidayDate" BETWEEN coalesce("criHolidayFrom", '-infinity') AND coalesce("criHolidayTo", 'infinity')
+      AND NOT EXISTS (SELECT 1 FROM "tlnkProviderNonOperationalDays" n WHERE n."ProviderID" = "criProviderID"
+                      AND n."NonOperationalDate"::date = h."HolidayDate"::date AND n."ClassroomID" IS NOT DISTINCT FROM nullif("criClassroomID", 0))
+$$;
+
+-- ScheduleController.CopySchedule: the schedule copied with its rows and their days to the new dates, provider,
+-- child and classroom (the old one stopping on criOldSchedStopDate when given); the new schedule's ID.
+CREATE OR REPLACE FUNCTION "CopySchedule"("criScheduleID" integer DEFAULT NULL, "criOldSchedStopDate" timestamp DEFAULT NULL,
+    "criNewStartDate" timestamp DEFAULT NULL, "criNewstopdate" timestamp DEFAULT NULL, "criNewProviderID" integer DEFAULT NULL,
+    "criNewChildID" integer DEFAULT NULL, "criNewClassroomID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    newid integer;
+    d record;
+    newdetail integer;
+BEGIN
+    INSERT INTO "tblSchedule" ("ChildID", "ProviderID", "StartDate", "StopDate", "BillingCategoryID", "WeeklyHoursRegular", "WeeklyHoursVacation",
+        "PrimaryProvider", "IncludeInProjection", "IncludeInFamilyFee", "PayFamily", "Related", "SiblingDiscount", "PayActual", "PayEnrolled",
+        "Premium", "SpecialNeedsRMRMultiplier", "UseCurrentDate", "ReferenceNumber", "Memo", "ClassroomID", "UserID", "EntryUserID", "EntryDate",
+        "AgeGroupID", "ProviderPaymentNotes", "CertificationNoteRegular", "CertificationNoteVacation")
+    SELECT coalesce(nullif("criNewChildID", 0), s."ChildID"), coalesce(nullif("criNewProviderID", 0), s."ProviderID"), "criNewStartDate",
+        "criNewstopdate", s."BillingCategoryID", s."WeeklyHoursRegular", s."WeeklyHoursVacation", s."PrimaryProvider", s."IncludeInProjection",
+        s."IncludeInFamilyFee", s."PayFamily", s."Related", s."SiblingDiscount", s."PayActual", s."PayEnrolled", s."Premium",
+        s."SpecialNeedsRMRMultiplier", s."UseCurrentDate", s."ReferenceNumber", s."Memo", coalesce(nullif("criNewClassroomID", 0), s."ClassroomID"),
+        "criUserID", "criUserID", localtimestamp, s."AgeGroupID", s."ProviderPaymentNotes", s."CertificationNoteRegular", s."CertificationNoteVacation"
+    FROM "tblSchedule" s WHERE s."ScheduleID" = "criScheduleID"
+    RETURNING "ScheduleID" INTO newid;
+    FOR d IN SELECT * FROM "tblScheduleDetail" x WHERE x."ScheduleID" = "criScheduleID" ORDER BY x."ScheduleDetailID" LOOP
+        INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours", "Evening",
+            "Weekend", "RateTypeID", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID",
+            "FullFeeRateBookDetailID", "ProgramID", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+        VALUES (newid, d."PaymentTypeID", d."Variable", d."StartTime", d."StopTime", d."Hours", d."WeeklyHours", d."Evening", d."Weekend",
+            d."RateTypeID", d."FullTimeRate", d."PartTimeRate", d."FullTimeCoPay", d."PartTimeCoPay", d."FullFeeRate", d."RateBookDetailID",
+            d."FullFeeRateBookDetailID", d."ProgramID", d."Breakfast", d."Lunch", d."Snack", d."Dinner", d."FixedFee")
+        RETURNING "ScheduleDetailID" INTO newdetail;
+        INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
+        SELECT newdetail, dd."DayID" FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID";
+    END LOOP;
+    IF "criOldSchedStopDate" IS NOT NULL THEN
+        UPDATE "tblSchedule" s SET "StopDate" = "criOldSchedStopDate", "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
+        WHERE s."ScheduleID" = "criScheduleID";
+    END IF;
+    RETURN newid;
+END
+$$;
+
+-- ScheduleController.AttendanceHistoryDateConflict: how many days of the child's attendance history with the
+-- provider fall outside the schedule's dates (criCheckOptions 1: before the start only, 2: after the stop only).
+CREATE OR REPLACE FUNCTION "Schedule_AttendanceHistoryDateConflict"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criCheckOptions" smallint DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblAttendanceHistory" h
+    WHERE h."ChildID" = "criChildID" AND h."ProviderID" = "criProviderID"
+      AND ((coalesce("criCheckOptions", 0) <> 2 AND h."AttendanceDate" < coalesce("criStartDate", '-infinity'))
+        OR (coalesce("criCheckOptions", 0) <> 1 AND h."AttendanceDate" > coalesce("criStopDate", 'infinity')))
+$$;
