@@ -749,3 +749,20 @@ LANGUAGE sql STABLE AS $$
       AND ((coalesce("criCheckOptions", 0) <> 2 AND h."AttendanceDate" < coalesce("criStartDate", '-infinity'))
         OR (coalesce("criCheckOptions", 0) <> 1 AND h."AttendanceDate" > coalesce("criStopDate", 'infinity')))
 $$;
+
+-- ProviderGarnishmentsController: the provider's garnishments, with the rate shown as a percentage (type 1) or an
+-- amount, the type by name and the payee (a provider) by name. No payment deducts from them here, so TotalDeducted
+-- is 0.
+CREATE OR REPLACE FUNCTION "ProviderGarnishmentItems"("criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("ProviderGarnishmentID" integer, "ProviderID" integer, "GarnishmentType" smallint, "PayTo" integer,
+    "GarnishmentRate" numeric, "GarnishmentTotal" numeric, "TotalDeducted" numeric, "StartDate" timestamp, "StopDate" timestamp,
+    "GarnishmentRateDisplay" text, "GarnishmentTypeDisplay" text, "PayToName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT g."ProviderGarnishmentID", g."ProviderID", g."GarnishmentType"::smallint, g."PayTo", g."GarnishmentRate", g."GarnishmentTotal", 0::numeric,
+           g."StartDate", g."StopDate",
+           CASE WHEN g."GarnishmentType" = 1 THEN to_char(g."GarnishmentRate", 'FM990.00') || '%' ELSE to_char(g."GarnishmentRate", 'FM$999,999,990.00') END,
+           CASE WHEN g."GarnishmentType" = 1 THEN 'Percentage' ELSE 'Amount' END, coalesce(p."ProviderName", '')
+    FROM "tblProviderGarnishment" g LEFT JOIN "tblProvider" p ON p."ProviderID" = g."PayTo"
+    WHERE g."ProviderID" = "criProviderID"
+    ORDER BY g."StartDate" DESC, g."ProviderGarnishmentID" DESC
+$$;
