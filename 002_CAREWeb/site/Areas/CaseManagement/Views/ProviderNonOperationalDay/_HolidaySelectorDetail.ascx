@@ -2,6 +2,6 @@
 <%= Html.Hidden("Year", ViewData("Year")) %>
 <ul>
 <% For Each h In If(ViewData("HolidayList"), New List(Of CAREData.FederalHolidays)) %>
-<li><input type="checkbox" name="Dates" value="<%= If(h.Date.HasValue, h.Date.Value.ToString("MM/dd/yyyy"), "") %>" /> <%= Html.Encode(h.Name) %> <%= If(h.Date.HasValue, h.Date.Value.ToString("MM/dd/yyyy"), "") %></li>
+<li><input type="checkbox" name="Dates" value="<%= If(h.Date Is Nothing, "", CDate(h.Date).ToString("MM/dd/yyyy")) %>" /> <%= Html.Encode(h.Name) %> <%= If(h.Date Is Nothing, "", CDate(h.Date).ToString("MM/dd/yyyy")) %></li>
 <% Next %>
 </ul>
