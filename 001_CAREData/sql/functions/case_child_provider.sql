@@ -766,3 +766,54 @@ LANGUAGE sql STABLE AS $$
     WHERE g."ProviderID" = "criProviderID"
     ORDER BY g."StartDate" DESC, g."ProviderGarnishmentID" DESC
 $$;
+
+-- ScheduleDetailTempRepository.QuickPickScheduleRateBook: the rates of the provider's rate book that fit a schedule
+-- row: descriptions of the payment type, program and billing category (or of none), whose sibling-discount,
+-- weekend, evening and special-needs flags (0 no, 1 yes, other any) match, the latest rate in effect on the date
+-- for the child's age and the rate type (any with criIgnoreRateBookRateType). RecordCount is the number of rates;
+-- a missing rate type or child age gives one row saying so.
+CREATE OR REPLACE FUNCTION "QuickPickScheduleRateBook"("criProviderID" integer DEFAULT NULL, "criFullFee" boolean DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criChildAge" numeric DEFAULT NULL, "criRateTypeID" smallint DEFAULT NULL,
+    "criPaymentTypeID" smallint DEFAULT NULL, "criSiblingDiscount" boolean DEFAULT NULL, "criWeekend" boolean DEFAULT NULL,
+    "criEvening" boolean DEFAULT NULL, "criSpecialNeeds" boolean DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criBillingCategoryID" integer DEFAULT NULL, "criIgnoreRateBookRateType" boolean DEFAULT NULL)
+RETURNS TABLE ("RateBookDetailID" integer, "Description" text, "RateTypeID" smallint, "RateType" text, "PaymentTypeID" smallint,
+    "PaymentType" text, "SiblingDiscount" text, "Weekend" text, "Evening" text, "SpecialNeeds" text, "ProgramName" text,
+    "BillingCategory" text, "EffectiveDate" timestamp, "StartAge" numeric, "StopAge" numeric, "FullTimeRate" numeric,
+    "PartTimeRate" numeric, "FullFeeRate" numeric, "RecordCount" integer, "MissingRateType" boolean, "MissingChildAge" boolean)
+LANGUAGE sql STABLE AS $$
+    WITH flag AS (SELECT f, CASE f WHEN 0 THEN 'No' WHEN 1 THEN 'Yes' ELSE 'Any' END AS txt FROM generate_series(0, 2) f),
+    r AS (
+        SELECT d."RateBookDetailID", de."RateBookDetailDescription", rr."RateTypeID", rt."RateType", de."PaymentTypeID", pt."PaymentType",
+               de."SiblingDiscount", de."Weekend", de."Evening", de."SpecialNeeds", pr."ProgramName", bc."BillingCategory",
+               rr."EffectiveDate", rr."StartAge", rr."StopAge", rr."FullTimeRate", rr."PartTimeRate", rr."FullFeeRate"
+        FROM "tblProvider" p JOIN "tblRateBookDetail" d ON d."RateBookID" = p."RateBookID"
+        JOIN "tlkpRateBookDetailDescription" de ON de."RateBookDetailDescriptionID" = d."RateBookDetailDescriptionID"
+        JOIN LATERAL (SELECT x.* FROM "tblRateBookDetailRate" x WHERE x."RateBookDetailID" = d."RateBookDetailID"
+                        AND x."EffectiveDate" <= coalesce("criEffectiveDate", current_date)
+                        AND "criChildAge" >= x."StartAge" AND "criChildAge" < x."StopAge"
+                        AND (coalesce("criIgnoreRateBookRateType", false) OR x."RateTypeID" = "criRateTypeID")
+                      ORDER BY x."EffectiveDate" DESC LIMIT 1) rr ON true
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = rr."RateTypeID" LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = de."PaymentTypeID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = de."ProgramID" LEFT JOIN "tlkpBillingCategory" bc ON bc."BillingCategoryID" = de."BillingCategoryID"
+        WHERE p."ProviderID" = "criProviderID" AND d."InactiveDate" IS NULL AND de."InactiveDate" IS NULL
+          AND de."FullFee" = coalesce("criFullFee", false)
+          AND (de."PaymentTypeID" IS NULL OR de."PaymentTypeID" = "criPaymentTypeID")
+          AND (de."ProgramID" IS NULL OR coalesce("criProgramID", 0) = 0 OR de."ProgramID" = "criProgramID")
+          AND (de."BillingCategoryID" IS NULL OR coalesce("criBillingCategoryID", 0) = 0 OR de."BillingCategoryID" = "criBillingCategoryID")
+          AND coalesce(de."SiblingDiscount", 2) IN (2, coalesce("criSiblingDiscount", false)::int)
+          AND coalesce(de."Weekend", 2) IN (2, coalesce("criWeekend", false)::int)
+          AND coalesce(de."Evening", 2) IN (2, coalesce("criEvening", false)::int)
+          AND coalesce(de."SpecialNeeds", 2) IN (2, coalesce("criSpecialNeeds", false)::int)
+    )
+    SELECT r."RateBookDetailID", r."RateBookDetailDescription", r."RateTypeID"::smallint, r."RateType", r."PaymentTypeID"::smallint, r."PaymentType",
+           (SELECT txt FROM flag WHERE f = coalesce(r."SiblingDiscount", 2)), (SELECT txt FROM flag WHERE f = coalesce(r."Weekend", 2)),
+           (SELECT txt FROM flag WHERE f = coalesce(r."Evening", 2)), (SELECT txt FROM flag WHERE f = coalesce(r."SpecialNeeds", 2)),
+           r."ProgramName", r."BillingCategory", r."EffectiveDate", r."StartAge", r."StopAge", r."FullTimeRate", r."PartTimeRate", r."FullFeeRate",
+           (count(*) OVER ())::integer, false, false
+    FROM r WHERE coalesce("criRateTypeID", 0) <> 0 AND "criChildAge" IS NOT NULL
+    UNION ALL
+    SELECT NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, 0,
+           coalesce("criRateTypeID", 0) = 0, "criChildAge" IS NULL
+    WHERE coalesce("criRateTypeID", 0) = 0 OR "criChildAge" IS NULL
+$$;
