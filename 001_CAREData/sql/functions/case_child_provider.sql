@@ -817,3 +817,39 @@ LANGUAGE sql STABLE AS $$
            coalesce("criRateTypeID", 0) = 0, "criChildAge" IS NULL
     WHERE coalesce("criRateTypeID", 0) = 0 OR "criChildAge" IS NULL
 $$;
+
+-- ScheduleDetailTempRepository.AutoGenerateSchedule: regular rows added to the schedule's working copy from the
+-- family's service needs in effect on the schedule's start: each need's latest schedule up to then gives a row
+-- per detail (its times widened by the travel minutes, its hours and days), in the child's default program.
+CREATE OR REPLACE FUNCTION "spGenerateAutoSchedule"("criScheduleID" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE plpgsql AS $$
+DECLARE
+    n record;
+    newid integer;
+BEGIN
+    FOR n IN
+        SELECT d.*, c."DefaultProgramID"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamilyServiceNeed" fn ON fn."FamilyID" = c."FamilyID"
+        JOIN LATERAL (SELECT x.* FROM "tblFamilyServiceNeedSchedule" x WHERE x."FamilyServiceNeedID" = fn."FamilyServiceNeedID"
+                        AND x."EffectiveDate" <= coalesce(s."StartDate", current_date) ORDER BY x."EffectiveDate" DESC LIMIT 1) ns ON true
+        JOIN "tblFamilyServiceNeedScheduleDetail" d ON d."FamilyServiceNeedScheduleID" = ns."FamilyServiceNeedScheduleID"
+        WHERE s."ScheduleID" = "criScheduleID"
+          AND coalesce(fn."StartDate", '-infinity') <= coalesce(s."StartDate", current_date)
+          AND coalesce(fn."StopDate", 'infinity') >= coalesce(s."StartDate", current_date)
+        ORDER BY d."FamilyServiceNeedScheduleDetailID"
+    LOOP
+        INSERT INTO "tmpScheduleDetail" ("ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours", "Evening",
+            "Weekend", "ProgramID", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+        SELECT "criScheduleID", pt."PaymentTypeID", n."Variable", n."StartTime" - make_interval(mins => coalesce(n."StartTravelTimeMinutes", 0)),
+            n."StopTime" + make_interval(mins => coalesce(n."EndTravelTimeMinutes", 0)), n."Hours", n."WeeklyHours", false,
+            coalesce(n."Saturday", false) OR coalesce(n."Sunday", false), n."DefaultProgramID", false, false, false, false, false
+        FROM "tlkpPaymentType" pt WHERE pt."PaymentTypeCode" = '01'
+        RETURNING "ScheduleDetailID" INTO newid;
+        INSERT INTO "tmpScheduleDetailDay" ("ScheduleDetailID", "DayID")
+        SELECT newid, v.day FROM (VALUES (1, n."Sunday"), (2, n."Monday"), (3, n."Tuesday"), (4, n."Wednesday"), (5, n."Thursday"),
+            (6, n."Friday"), (7, n."Saturday")) v(day, used) WHERE coalesce(v.used, false);
+    END LOOP;
+END
+$$;
