@@ -853,3 +853,45 @@ BEGIN
     END LOOP;
 END
 $$;
+
+-- ScheduleRepository.ChildSchoolHours: the school hours (SchoolHoursID) of the school the schedule's child attends
+-- on the schedule's start; 0 when none.
+CREATE OR REPLACE FUNCTION "sfrmSchedule_GetChildSchoolHours"("criScheduleID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT cs."SchoolHoursID" FROM "tblSchedule" s JOIN "tlnkChildSchool" cs ON cs."ChildID" = s."ChildID"
+                     WHERE s."ScheduleID" = "criScheduleID"
+                       AND coalesce(cs."StartDate", '-infinity') <= coalesce(s."StartDate", current_date)
+                       AND coalesce(cs."StopDate", 'infinity') >= coalesce(s."StartDate", current_date)
+                     ORDER BY cs."StartDate" DESC NULLS LAST LIMIT 1), 0)
+$$;
+
+-- ScheduleController.ValidateRMRByScheduleSyncRateBook: how many of the schedule's working-copy rows are above the
+-- RMR in effect on the date (as Schedule_ValidateRMR finds them).
+CREATE OR REPLACE FUNCTION "Schedule_SyncRateBook_RMRValidate"("criScheduleID" integer DEFAULT NULL, "criChildAge" numeric DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblSchedule" s,
+        LATERAL "Schedule_ValidateRMR"(s."ScheduleID", s."ChildID", s."ProviderID", NULL, "criEffectiveDate", "criEffectiveDate", NULL, NULL, false, true) v
+    WHERE s."ScheduleID" = "criScheduleID" AND v."AboveRMR"
+$$;
+
+-- ScheduleRepository.ValidateRMRBySchedule_SetCoPay: on the rows above the RMR (working copy when criTemp) the
+-- part of the rate above it becomes the co-pay of the row's full-time (part-time) rate.
+CREATE OR REPLACE FUNCTION "Schedule_ValidateRMR_SetCoPay"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
+    "criUseCurrentDate" boolean DEFAULT NULL, "criTemp" boolean DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    WITH v AS (SELECT * FROM "Schedule_ValidateRMR"("criScheduleID", "criChildID", "criProviderID", "criProviderTypeID", "criStartDate",
+                   "criStopDate", "criWeeklyHoursRegular", "criWeeklyHoursVacation", "criUseCurrentDate", "criTemp") WHERE "AboveRMR"),
+    t AS (
+        UPDATE "tmpScheduleDetail" d SET "FullTimeCoPay" = CASE WHEN d."FullTimeRate" = v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."FullTimeCoPay" END,
+            "PartTimeCoPay" = CASE WHEN d."FullTimeRate" IS DISTINCT FROM v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."PartTimeCoPay" END
+        FROM v WHERE coalesce("criTemp", false) AND d."ScheduleDetailID" = v."ScheduleDetailID" RETURNING 1)
+    UPDATE "tblScheduleDetail" d SET "FullTimeCoPay" = CASE WHEN d."FullTimeRate" = v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."FullTimeCoPay" END,
+        "PartTimeCoPay" = CASE WHEN d."FullTimeRate" IS DISTINCT FROM v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."PartTimeCoPay" END
+    FROM v WHERE NOT coalesce("criTemp", false) AND d."ScheduleDetailID" = v."ScheduleDetailID"
+$$;
