@@ -21,17 +21,6 @@ LANGUAGE sql STABLE AS $$
                              WHERE c."ChildID" = child AND "ppUserDivision"(uid, f."DivisionID")) THEN 1 ELSE 0 END
 $$;
 
--- Rights the user's provider restrictions give on a family: the least of those on the providers scheduled for its
--- children (NULLs when none restricts), as SecurityValidator.CheckUserDataRestrictionRights reads them.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN
-        (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- The regional market rate (RMR) for the RMR description of the program (the provider's, where the program uses
 -- the provider's), the provider's type, the child's age bracket, the care time and the rate type, as of a date
 -- (ValidateRMR.ReturnRMR); NULL when none is set.
@@ -162,15 +151,16 @@ LANGUAGE sql STABLE AS $$
                 ELSE "ppChildDivision"("criUserID", "criChildID") END
 $$;
 
--- Payments already queued or vouchered (not void) for the child at the provider over any of the dates: their count.
-CREATE OR REPLACE FUNCTION "ppDuplicates"(child integer, prov integer, prog integer, d1 timestamp, d2 timestamp, fixedonly boolean)
+-- Payments already queued or vouchered (not void) for the child at the provider over any of the dates: their count;
+-- fixed payments (those with no schedule) or the others.
+CREATE OR REPLACE FUNCTION "ppDuplicates"(child integer, prov integer, prog integer, d1 timestamp, d2 timestamp, fixed boolean)
 RETURNS integer LANGUAGE sql STABLE AS $$
     SELECT ((SELECT count(*) FROM "tblProviderPaymentQueue" q WHERE q."ChildID" = child AND q."ProviderID" = prov
                 AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog) AND q."StartDate" <= d2 AND q."StopDate" >= d1
-                AND (NOT fixedonly OR q."ScheduleID" IS NULL))
+                AND (q."ScheduleID" IS NULL) = fixed)
           + (SELECT count(*) FROM "tblAPLedger" l WHERE l."ChildID" = child AND l."ProviderID" = prov AND NOT l."Void"
                 AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog) AND l."StartDate" <= d2 AND l."StopDate" >= d1
-                AND l."Total" > 0 AND (NOT fixedonly OR l."ScheduleID" IS NULL)))::integer
+                AND l."Total" > 0 AND (l."ScheduleID" IS NULL) = fixed))::integer
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_DuplicatePayment"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
@@ -256,6 +246,195 @@ BEGIN
     DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT id FROM pp_days);
     RETURN n;
 END
+$$;
+
+-- The recorded attendance of the days is copied out for editing (tmpAttendanceHistoryDetail), replacing earlier copies.
+CREATE OR REPLACE FUNCTION "sinsAttendanceHistoryDetail_Temp"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH days AS (SELECT a."AttendanceHistoryID" AS id FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID"
+                  AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"),
+    d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT id FROM days) RETURNING 1),
+    i AS (INSERT INTO "tmpAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID", "ScheduleDetailID",
+              "RateTypeID", "FullTimeRate", "PartTimeRate", "Pay", "EveningWeekendPercentageWeekly", "EveningWeekendPercentageMonthly")
+          SELECT x."AttendanceHistoryID", x."TimeIn", x."TimeOut", x."Hours", x."ProgramID", x."ClassroomID", x."ScheduleDetailID", x."RateTypeID",
+                 x."FullTimeRate", x."PartTimeRate", x."Pay", x."EveningWeekendPercentageWeekly", x."EveningWeekendPercentageMonthly"
+          FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" IN (SELECT id FROM days) AND (SELECT count(*) FROM d) >= 0
+          RETURNING 1)
+    SELECT count(*)::integer FROM i
+$$;
+
+-- Attendance as the schedule sets it, for each scheduled day of the dates that has none: its hours and times.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_DefaultAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH sd AS (
+        SELECT d.*, g::date AS day FROM "tblSchedule" s JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID" AND NOT d."FixedFee",
+             generate_series(greatest("criStartDate", s."StartDate"), least("criStopDate", coalesce(s."StopDate", "criStopDate")), interval '1 day') g
+        WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID" AND coalesce(d."Hours", 0) > 0
+          AND CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID")
+                   THEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID" AND dd."DayID" = extract(dow FROM g) + 1)
+                   ELSE extract(isodow FROM g) <= 5 END
+          AND NOT EXISTS (SELECT 1 FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date)),
+    h AS (INSERT INTO "tblAttendanceHistory" ("ChildID", "ProviderID", "AttendanceDate", "TotalHours", "Breakfast", "Lunch", "Snack", "Dinner")
+          SELECT DISTINCT ON (day) "criChildID", "criProviderID", day, "Hours", "Breakfast", "Lunch", "Snack", "Dinner" FROM sd ORDER BY day, "ScheduleDetailID"
+          RETURNING "AttendanceHistoryID", "AttendanceDate"),
+    x AS (INSERT INTO "tblAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ScheduleDetailID", "RateTypeID",
+              "FullTimeRate", "PartTimeRate", "Pay", "ManualEntry")
+          SELECT DISTINCT ON (h."AttendanceHistoryID") h."AttendanceHistoryID", h."AttendanceDate" + sd."StartTime"::time, h."AttendanceDate" + sd."StopTime"::time,
+                 sd."Hours", sd."ProgramID", sd."ScheduleDetailID", sd."RateTypeID", sd."FullTimeRate", sd."PartTimeRate", true, false
+          FROM h JOIN sd ON sd.day = h."AttendanceDate"::date ORDER BY h."AttendanceHistoryID", sd."ScheduleDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM x
+$$;
+
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_CheckAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblAttendanceHistory" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID"
+        AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+$$;
+
+-- The days of attendance being edited: each day's times (tmpAttendanceHistoryDetail) beside the enrolled ones of the
+-- schedule detail, its absence and its week of the month.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer, "AbsenceType" text,
+    "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp, "Hours" numeric,
+    "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean, "ScheduleID" integer,
+    "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "AttendanceID" integer, "Week" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT t."AttendanceHistoryDetailID", a."AttendanceDate", trim(to_char(a."AttendanceDate", 'Day')),
+           coalesce(ab."AbsenceTypeID", 0)::integer, at."AbsenceType", sd."StartTime", sd."StopTime", sd."Hours", t."TimeIn", t."TimeOut",
+           coalesce(t."Hours", a."TotalHours"), t."ProgramID", p."ProgramName", coalesce(t."ClassroomID", a."ClassroomID"), c."ClassName",
+           t."ScheduleDetailID" IS NOT NULL AND sd."ScheduleDetailID" IS NOT NULL, sd."ScheduleID", t."ScheduleDetailID", t."RateTypeID"::integer,
+           rt."RateType", t."FullTimeRate", t."PartTimeRate", a."AttendanceHistoryID", ((extract(day FROM a."AttendanceDate")::integer - 1) / 7) + 1
+    FROM "tblAttendanceHistory" a
+    LEFT JOIN "tmpAttendanceHistoryDetail" t ON t."AttendanceHistoryID" = a."AttendanceHistoryID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleDetailID" = t."ScheduleDetailID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = t."ProgramID"
+    LEFT JOIN "tblClassroom" c ON c."ClassroomID" = coalesce(t."ClassroomID", a."ClassroomID")
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = t."RateTypeID"
+    LEFT JOIN LATERAL (SELECT x."AbsenceTypeID" FROM "tblChildAbsence" x WHERE x."ChildID" = a."ChildID"
+                       AND a."AttendanceDate" BETWEEN x."AbsenceStartDate" AND x."AbsenceStopDate" LIMIT 1) ab ON true
+    LEFT JOIN "tlkpAbsenceType" at ON at."AbsenceTypeID" = ab."AbsenceTypeID"
+    WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+    ORDER BY a."AttendanceDate", t."AttendanceHistoryDetailID"
+$$;
+
+-- The notes typed with the payment go on the calculated payments for the dates.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateNotes"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaymentNotes" text DEFAULT NULL,
+    "criFamilySpecialistsNotes" text DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblTimeSheetResult" SET "Notes" = coalesce(nullif("criPaymentNotes", ''), "Notes"),
+                   "FamilySpecialistNotes" = coalesce(nullif("criFamilySpecialistsNotes", ''), "FamilySpecialistNotes")
+               WHERE "ChildID" = "criChildID" AND "ProviderID" = "criProviderID" AND "StartDate" <= "criStopDate" AND "StopDate" >= "criStartDate" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- Attendance being edited for the dates is dropped (tmpAttendanceHistoryDetail).
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryID" IN (SELECT a."AttendanceHistoryID" FROM "tblAttendanceHistory" a
+                   WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate")
+               RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+-- The share of the schedule's hours of the payment type that fall in evenings or weekends, in percent.
+CREATE OR REPLACE FUNCTION "TimeSheetEdit_CalculateEveningWeekendPercent"("criScheduleID" integer DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL)
+RETURNS TABLE ("Percent" numeric) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(round(100 * sum(coalesce(d."WeeklyHours", d."Hours", 0)) FILTER (WHERE d."Evening" OR d."Weekend")
+                          / nullif(sum(coalesce(d."WeeklyHours", d."Hours", 0)), 0), 2), 0)
+    FROM "tblScheduleDetail" d WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criPaymentTypeID", 0) = 0 OR d."PaymentTypeID" = "criPaymentTypeID")
+$$;
+
+-- The most units the dates allow for a weekly rate (a fifth of the days) or a monthly one (each month's share of days).
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_ValidateUnits"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criRateTypeCode" text DEFAULT NULL)
+RETURNS TABLE ("Units" numeric) LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN "criRateTypeCode" IN ('3', '03') THEN round(("criStopDate"::date - "criStartDate"::date + 1) * 0.2, 2)
+                ELSE (SELECT sum(round((least("criStopDate"::date, (m + interval '1 month - 1 day')::date) - greatest("criStartDate"::date, m::date) + 1)
+                                       / extract(day FROM m + interval '1 month - 1 day'), 2))
+                      FROM generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m) END
+$$;
+
+-- Days of the dates the child was absent.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_AbsenceCount"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("Total" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT count(DISTINCT g::date)::integer FROM "tblChildAbsence" x,
+        generate_series(greatest(x."AbsenceStartDate", "criStartDate"), least(x."AbsenceStopDate", "criStopDate"), interval '1 day') g
+    WHERE x."ChildID" = "criChildID"
+$$;
+
+-- A payment the child's program groups do not allow yet: 1 for a future month, 2 for the present one.
+CREATE OR REPLACE FUNCTION "PPEntry_ValidateCalculationDates"("criDivisionID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL) RETURNS TABLE ("ChildID" integer, "TSEPreventDate" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "criChildID", max(CASE WHEN g."TSEPreventFutureMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) + interval '1 month' THEN 1
+                                  WHEN g."TSEPreventPresentMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) THEN 2 END)
+    FROM "tlnkChildProgram" cp JOIN "tblProgram" p ON p."ProgramID" = cp."ProgramID" JOIN "tlkpProgramGroup" g ON g."ProgramGroupID" = p."ProgramGroupID"
+    WHERE cp."ChildID" = "criChildID" AND (coalesce("criProgramID", 0) = 0 OR cp."ProgramID" = "criProgramID")
+    HAVING max(CASE WHEN g."TSEPreventFutureMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) + interval '1 month' THEN 1
+                    WHEN g."TSEPreventPresentMonth" AND "criStopDate" >= date_trunc('month', localtimestamp) THEN 2 END) IS NOT NULL
+$$;
+
+-- 1 when the month before the dates is paid (queued or vouchered) for the child at the provider, or was not scheduled.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ValidateSubmissionOfPriorMonthPayment"("criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    WITH m AS (SELECT date_trunc('month', "criStartDate") - interval '1 month' AS d1, date_trunc('month', "criStartDate") - interval '1 day' AS d2)
+    SELECT CASE WHEN "ppDuplicates"("criChildID", "criProviderID", 0, m.d1, m.d2, false) > 0
+                  OR NOT EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+                                 AND s."StartDate" <= m.d2 AND coalesce(s."StopDate", m.d1) >= m.d1) THEN 1 ELSE 0 END
+    FROM m
+$$;
+
+-- The child's needs that raise the RMR over the dates (tlnkChildSpecialNeed): special needs code 04 is exceptional
+-- needs, 05 severely handicapped, any other special needs.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_Child"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(bool_or(coalesce(n."SpecialNeedCode", '') NOT IN ('04', '05')), false), coalesce(bool_or(n."SpecialNeedCode" = '04'), false),
+           coalesce(bool_or(n."SpecialNeedCode" = '05'), false)
+    FROM "tlnkChildSpecialNeed" c JOIN "tlkpSpecialNeed" n ON n."SpecialNeedID" = c."SpecialNeedID"
+    WHERE c."ChildID" = "criChildID" AND coalesce(c."StartDate", "criStopDate") <= "criStopDate" AND coalesce(c."StopDate", "criStartDate") >= "criStartDate"
+$$;
+
+-- The share of evening and weekend hours in the child's schedules at the provider over the dates, in percent.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_TotalEveningWeekend"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL) RETURNS TABLE ("EveningWeekendPercent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(round(100 * sum(coalesce(d."WeeklyHours", d."Hours", 0)) FILTER (WHERE d."Evening" OR d."Weekend")
+                          / nullif(sum(coalesce(d."WeeklyHours", d."Hours", 0)), 0), 2), 0)
+    FROM "tblSchedule" s JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+      AND coalesce(s."StartDate", "criStopDate") <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
+$$;
+
+-- Payments calculated above the monthly RMR are marked, and a line takes the excess off.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_InsertMonthlyRMR"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criMonthlyRMR" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH r AS (SELECT t.* FROM "tblTimeSheetResult" t WHERE t."ChildID" = "criChildID" AND t."ProviderID" = "criProviderID"
+                   AND t."StartDate" <= "criStopDate" AND t."StopDate" >= "criStartDate" AND NOT t."InExcessOfMonthlyRMR"),
+    excess AS (SELECT r."UserID", sum(r."Total") - "criMonthlyRMR" AS amount, min(r."ResultID") AS first FROM r GROUP BY r."UserID"
+               HAVING sum(r."Total") > "criMonthlyRMR"),
+    u AS (UPDATE "tblTimeSheetResult" t SET "InExcessOfMonthlyRMR" = true FROM excess e
+          WHERE t."ResultID" IN (SELECT r."ResultID" FROM r WHERE r."UserID" = e."UserID") RETURNING 1)
+    INSERT INTO "tblTimeSheetResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate",
+        "StopDate", "Evening", "Weekend", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
+        "Breakfast", "Lunch", "Snack", "Dinner", "RMRCapped", "Notes")
+    SELECT t."UserID", t."FamilyID", t."ChildID", t."ProgramID", t."ScheduleID", t."ScheduleDetailID", t."ProviderID", "criStartDate", "criStopDate",
+           false, false, t."PaymentTypeID", t."RateTypeID", t."CareTimeID", -e.amount, 1, -e.amount, true, false, false, false, false, true,
+           'In excess of the monthly RMR ' || to_char("criMonthlyRMR", 'FM999999990.00')
+    FROM excess e JOIN "tblTimeSheetResult" t ON t."ResultID" = e.first
+    WHERE (SELECT count(*) FROM u) >= 0
+    RETURNING 1
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
@@ -536,7 +715,7 @@ LANGUAGE sql STABLE AS $$
     SELECT least(count(*), 255)::smallint FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criStartDate",
         "criStopDate", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
         "criProviderTypeID", 0, "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
-    WHERE "ppDuplicates"(q."ChildID", q."ProviderID", q."ProgramID", q."StartDate", q."StopDate", false) > 1
+    WHERE "ppDuplicates"(q."ChildID", q."ProviderID", q."ProgramID", q."StartDate", q."StopDate", q."ScheduleID" IS NULL) > 1
 $$;
 
 -- Marks the selected rows as being processed by the user (those no one else holds).
@@ -868,6 +1047,221 @@ CREATE OR REPLACE FUNCTION "GetDefaultExportFile"(
     "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL, "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
 RETURNS TABLE ("ExportFile" text) LANGUAGE sql STABLE AS $$
     SELECT o."OptionValue" FROM "tlkpOption" o WHERE lower(o."OptionName") = 'defaultexportfile' ORDER BY o."OptionID" LIMIT 1
+$$;
+
+-- Direct deposit: each voucher (not void, not yet deposited) of a provider paid by direct deposit the criteria select is
+-- paid by a deposit numbered from criRptCheckNumberStart (else the bank account's next number; tblCheck, DirectDeposit)
+-- and marked exported for direct deposit. A line a deposit: number, date, transit and account number, amount, payee.
+CREATE OR REPLACE FUNCTION "spVoucherExport_DirectDeposit"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criRptBankAccountID" integer DEFAULT NULL, "criRptCheckNumberStart" integer DEFAULT NULL, "criRptCheckDate" timestamp DEFAULT NULL,
+    "criRptPreviouslyPrinted" boolean DEFAULT NULL, "criProviderAddress" integer DEFAULT NULL, "criDuplicateRun" boolean DEFAULT NULL)
+RETURNS TABLE ("DepositNumber" text, "DepositDate" text, "TransitNumber" text, "AccountNumber" text, "Amount" text, "Payee" text)
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    num integer;
+    chk integer;
+BEGIN
+    num := coalesce(nullif("criRptCheckNumberStart", 0), (SELECT b."NextCheckNumber" FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID"), 1);
+    FOR v IN SELECT l."BatchID", l."VoucherID", l."ProviderID", max(l."FamilyID") AS fam, l."PayFamily", sum(l."Total") AS total,
+                    p."BankTransitNumber", p."BankAccountNumber"
+             FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+             WHERE l."DataSource" = 1 AND NOT l."Void" AND NOT l."DirectDepositExport" AND p."DirectDeposit" AND l."PayFamily" = 0
+             GROUP BY l."BatchID", l."VoucherID", l."ProviderID", l."PayFamily", p."BankTransitNumber", p."BankAccountNumber"
+             ORDER BY l."BatchID", l."VoucherID" LOOP
+        INSERT INTO "tblCheck" ("CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
+        VALUES (num, nullif("criRptBankAccountID", 0), coalesce("criRptCheckDate", localtimestamp::date), localtimestamp, true, false, false)
+        RETURNING "CheckID" INTO chk;
+        UPDATE "tblAPLedger" SET "CheckID" = chk, "DirectDepositExport" = true, "DirectDepositExportDate" = localtimestamp
+        WHERE "BatchID" = v."BatchID" AND "VoucherID" = v."VoucherID" AND NOT "Void";
+        "DepositNumber" := num::text; "DepositDate" := to_char(coalesce("criRptCheckDate", localtimestamp), 'MMDDYYYY');
+        "TransitNumber" := coalesce(v."BankTransitNumber", ''); "AccountNumber" := coalesce(v."BankAccountNumber", '');
+        "Amount" := to_char(v.total, 'FM0000000000.00'); "Payee" := "ppPayee"(v."PayFamily", v.fam, v."ProviderID");
+        RETURN NEXT;
+        num := num + 1;
+    END LOOP;
+    UPDATE "tlkpBankAccount" SET "NextCheckNumber" = greatest("NextCheckNumber", num) WHERE "BankAccountID" = "criRptBankAccountID";
+END
+$$;
+
+-- The GEARS export: a line a payment (not void) the criteria select: the family's GEARS client, case, service month,
+-- amount and provider.
+CREATE OR REPLACE FUNCTION "spVoucherExport_GEARS"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("ClientID" text, "CaseNumber" text, "ServiceMonth" text, "Amount" text, "Provider" text)
+LANGUAGE sql STABLE AS $$
+    SELECT rpad(coalesce(f."PrimaryGEARSClientID", ''), 10), rpad(coalesce(c."CaseNumber", ''), 12), to_char(l."StartDate", 'MMYYYY'),
+           to_char(l."Total", 'FM0000000.00'), rpad(coalesce(p."ProviderName", ''), 30)
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID" LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID" LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    WHERE NOT l."Void" ORDER BY l."BatchID", l."VoucherID", l."LedgerID"
+$$;
+
+-- Garnishments: from each voucher (not void, not paid by a check or deposit, not garnished yet) of a provider with a
+-- garnishment running on the voucher's date, the garnishment's share is taken (GarnishmentType 1: GarnishmentRate
+-- percent of the voucher, else GarnishmentRate itself), up to what is left of GarnishmentTotal, and paid to the
+-- garnishment's payee (PayTo, a provider) on a voucher of its own in the same batch.
+CREATE OR REPLACE FUNCTION "sinsAPLedger_ProviderGarnishment"("criGarnishingUserID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    amt numeric;
+    n integer := 0;
+BEGIN
+    FOR v IN SELECT l."BatchID", l."VoucherID", min(l."LedgerID") AS first, sum(l."Total") AS total, g."ProviderGarnishmentID" AS gid,
+                    g."GarnishmentType", g."GarnishmentRate", g."GarnishmentTotal", g."PayTo"
+             FROM "tblAPLedger" l JOIN "tblProviderGarnishment" g ON g."ProviderID" = l."ProviderID"
+                  AND l."LedgerDate" BETWEEN g."StartDate" AND g."StopDate" + interval '1 day' - interval '1 second'
+             WHERE NOT l."Void" AND l."CheckID" IS NULL AND l."PayFamily" = 0
+               AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" x WHERE x."BatchID" = l."BatchID" AND x."VoucherID" = l."VoucherID" AND x."ProviderGarnishmentID" IS NOT NULL)
+             GROUP BY l."BatchID", l."VoucherID", g."ProviderGarnishmentID" ORDER BY l."BatchID", l."VoucherID" LOOP
+        amt := least(CASE WHEN v."GarnishmentType" = 1 THEN round(v.total * v."GarnishmentRate" / 100, 2) ELSE v."GarnishmentRate" END,
+                     v."GarnishmentTotal" - coalesce((SELECT sum(x."Total") FROM "tblAPLedger" x WHERE x."ProviderGarnishmentID" = v.gid AND x."Total" > 0 AND NOT x."Void"), 0),
+                     v.total);
+        CONTINUE WHEN amt <= 0;
+        INSERT INTO "tblAPLedger" ("LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID",
+            "ProviderGarnishmentID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total",
+            "InExcessOfMonthlyRMR", "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "Notes")
+        SELECT l."LedgerDate", l."ControlNumber", l."BatchID", s.voucher, CASE WHEN s.voucher = l."VoucherID" THEN l."FamilyID" END,
+               CASE WHEN s.voucher = l."VoucherID" THEN l."ChildID" END, l."ProgramID", s.prov, v.gid, l."StartDate", l."StopDate",
+               l."PaymentTypeID", l."RateTypeID", l."CareTimeID", s.sign * amt, 1, s.sign * amt, false, coalesce("criGarnishingUserID", l."UserID"),
+               false, false, false, 0, false, false, false, false, 'Garnishment'
+        FROM "tblAPLedger" l, (VALUES (v."VoucherID", -1, (SELECT x."ProviderID" FROM "tblAPLedger" x WHERE x."LedgerID" = v.first)),
+                                      ((SELECT "ID" FROM "spGetNextID"('VoucherID')), 1, v."PayTo")) s(voucher, sign, prov)
+        WHERE l."LedgerID" = v.first;
+        n := n + 2;
+    END LOOP;
+    RETURN n;
+END
+$$;
+
+-- Garnishment lines already in the vouchers the criteria select: their count.
+CREATE OR REPLACE FUNCTION "sfrmVoucherHistory_DuplicateProviderGarnishment"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."ProviderGarnishmentID" IS NOT NULL
+$$;
+
+-- Funding source transfer: the payments of criTransferProgramID (exported between the export dates, where given) the
+-- criteria select, and their move to the program criTransferProgramIDTo (dated, in TransferDate).
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_FundingSourceTransferPaymentList"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criVoucherDateFrom" timestamp DEFAULT NULL, "criVoucherDateTo" timestamp DEFAULT NULL,
+    "criExportStartDate" timestamp DEFAULT NULL, "criExportStopDate" timestamp DEFAULT NULL,
+    "criTransferProgramID" integer DEFAULT NULL)
+RETURNS TABLE ("LedgerDate" timestamp, "ExportDate" timestamp, "StartDate" timestamp, "StopDate" timestamp, "VoucherID" integer,
+    "ProgramName" text, "ChildName" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."LedgerDate", l."ExportDate", l."StartDate", l."StopDate", l."VoucherID", p."ProgramName", c."LastName" || ', ' || c."FirstName", l."Total"
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "criVoucherDateFrom",
+        "criVoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID" LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    WHERE NOT l."Void" AND (coalesce("criTransferProgramID", 0) = 0 OR l."ProgramID" = "criTransferProgramID")
+      AND ("criExportStartDate" IS NULL OR l."ExportDate" >= "criExportStartDate") AND ("criExportStopDate" IS NULL OR l."ExportDate" < "criExportStopDate"::date + 1)
+    ORDER BY l."VoucherID", l."LedgerID"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentHistory_FundingSourceTransferPayment"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criExportStartDate" timestamp DEFAULT NULL, "criExportStopDate" timestamp DEFAULT NULL,
+    "criTransferProgramID" integer DEFAULT NULL, "criTransferProgramIDTo" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tblAPLedger" SET "ProgramID" = "criTransferProgramIDTo", "TransferDate" = localtimestamp
+               WHERE coalesce("criTransferProgramIDTo", 0) <> 0 AND "LedgerID" IN (SELECT l."LedgerID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "criLedgerStartDate",
+        "criLedgerStopDate", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+                   WHERE l."DataSource" = 1 AND NOT l."Void" AND l."ProgramID" = "criTransferProgramID"
+                     AND ("criExportStartDate" IS NULL OR l."ExportDate" >= "criExportStartDate")
+                     AND ("criExportStopDate" IS NULL OR l."ExportDate" < "criExportStopDate"::date + 1)) RETURNING 1)
+    SELECT count(*)::integer FROM u
 $$;
 
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
