@@ -2,18 +2,6 @@
 -- parametered as the code calls them (EF function imports by their ObjectParameter names; DatabaseUtilities and
 -- SqlCommand callers by their SqlParameter names without the "@"). Computed from the tables.
 
--- SecurityValidator.CheckUserDataRestrictionRights: the user's rights over the providers that care for a child of
--- the family (tlnkProviderSecurity), the narrowest of each; one row, all NULL when no such provider is restricted.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::int), min(ps."CanAdd"::int), min(ps."CanEdit"::int), min(ps."CanDelete"::int)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID"
-      AND ps."ProviderID" IN (SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-                              WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- ProviderRepository.AssignedPrograms / UnassignedPrograms: the programs linked to the provider (tlnkProviderProgram),
 -- and the active programs not linked to it, by name.
 CREATE OR REPLACE FUNCTION "AssignedProviderPrograms"("ProviderID" integer DEFAULT NULL)
@@ -408,15 +396,6 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeCode" = c.code
     LEFT JOIN d ON d."PaymentTypeID" = pt."PaymentTypeID"
     GROUP BY c.code, c.n ORDER BY c.n
-$$;
-
--- ScheduleDetailTempRepository.GetChildProgram: the child-level program of the schedule's child (its default
--- program; 0 when it has none), for a new schedule row.
-CREATE OR REPLACE FUNCTION "ScheduleDetail_GetProgram"("criScheduleID" integer DEFAULT NULL)
-RETURNS integer
-LANGUAGE sql STABLE AS $$
-    SELECT coalesce((SELECT c."DefaultProgramID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-                     WHERE s."ScheduleID" = "criScheduleID"), 0)
 $$;
 
 -- ScheduleDetailTempRepository.AdditionalScheduleDetailData: the schedule's rows of the regular or (criVacation)
@@ -894,4 +873,44 @@ LANGUAGE sql AS $$
     UPDATE "tblScheduleDetail" d SET "FullTimeCoPay" = CASE WHEN d."FullTimeRate" = v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."FullTimeCoPay" END,
         "PartTimeCoPay" = CASE WHEN d."FullTimeRate" IS DISTINCT FROM v."Rate" THEN v."Rate" - v."MarketRate" ELSE d."PartTimeCoPay" END
     FROM v WHERE NOT coalesce("criTemp", false) AND d."ScheduleDetailID" = v."ScheduleDetailID"
+$$;
+
+-- FamilyRepository.CheckOnAidCalWorks: the family's income assessments that count CalWORKs income (an income
+-- source coded or named CalWORKs), newest first; none when the family is not on aid.
+CREATE OR REPLACE FUNCTION "CheckOnAidCalWorks"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "EffectiveDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT h."FamilyID", h."EffectiveDate" FROM "tblFamilyIncomeFeeHistory" h
+    JOIN "tlnkFamilyIncome" i ON i."IncomeFeeID" = h."IncomeFeeID" JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+    WHERE h."FamilyID" = "criFamilyID" AND (s."IncomeSource" ILIKE '%calworks%' OR s."IncomeSourceCode" ILIKE 'CW%')
+    ORDER BY h."EffectiveDate" DESC
+$$;
+
+-- FamilyIncomeFeeHistoryRepository.GetPriorIncome: the family's latest income assessment before the date.
+CREATE OR REPLACE FUNCTION "GetPriorIncome"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("EffectiveDate" timestamp, "IncomeTotal" numeric, "Size" smallint, "FamilyFeeType" smallint)
+LANGUAGE sql STABLE AS $$
+    SELECT h."EffectiveDate", h."IncomeTotal", h."Size"::smallint, coalesce(h."FamilyFeeType", 0)::smallint FROM "tblFamilyIncomeFeeHistory" h
+    WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" < coalesce("criEffectiveDate", 'infinity')
+    ORDER BY h."EffectiveDate" DESC LIMIT 1
+$$;
+
+-- FamilyRepository.SearchEmployer: employers by ID or name (part); empty criteria match all.
+CREATE OR REPLACE FUNCTION "SearchEmployer"("criEmployerID" integer DEFAULT NULL, "criEmployer" text DEFAULT NULL)
+RETURNS TABLE ("Employer_ID" integer, "Employer" text, "IndustryTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT e."EmployerID", e."Employer", e."IndustryTypeID" FROM "tlkpEmployer" e
+    WHERE (coalesce("criEmployerID", 0) = 0 OR e."EmployerID" = "criEmployerID")
+      AND (coalesce("criEmployer", '') = '' OR e."Employer" ILIKE '%' || "criEmployer" || '%')
+    ORDER BY e."Employer"
+$$;
+
+-- FamilyRepository's specialist change: the family's open reminders and compliance entries of the old primary
+-- specialist pass to the new one.
+CREATE OR REPLACE FUNCTION "TransferComplianceSpecialist"("criFamilyID" integer DEFAULT NULL, "criOldPrimarySpecialistID" integer DEFAULT NULL,
+    "criNewPrimarySpecialistID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tlnkFamilyReminder" r SET "SpecialistID" = "criNewPrimarySpecialistID", "UpdateDate" = localtimestamp
+    WHERE r."FamilyID" = "criFamilyID" AND r."SpecialistID" IS NOT DISTINCT FROM "criOldPrimarySpecialistID" AND r."CompletionDate" IS NULL
 $$;
