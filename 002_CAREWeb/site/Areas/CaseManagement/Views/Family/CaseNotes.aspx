@@ -2,5 +2,6 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Case notes</h3>
-    <% Html.RenderAction("List", "FamilyCaseNote", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", "FamilyCaseNote", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
+    <% Html.RenderAction("ListContent", "FamilyCaseNote", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
 </asp:Content>

@@ -2,5 +2,6 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Notices of action</h3>
-    <% Html.RenderAction("List", "FamilyNOA", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", "FamilyNOA", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
+    <% Html.RenderAction("ListContent", "FamilyNOA", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
 </asp:Content>
