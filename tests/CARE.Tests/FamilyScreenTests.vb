@@ -85,4 +85,32 @@ Public Class FamilyScreenTests
             End Using
         End Using
     End Function
+
+    ''' <summary>A family sub-screen of the generic kind: a row added through its Create form shows on the family's tab,
+    ''' its Update changes it and its Delete removes it.</summary>
+    <Theory>
+    <InlineData("StatusEntry", "/CaseManagement/Family/{0}/StatusEntry/", "StatusMemo", "StatusID|1|StatusStartDate|01/01/2026")>
+    <InlineData("CaseNumber", "/CaseManagement/FamilyCaseNumber/", "CaseNumber", "StartDate|01/01/2026")>
+    <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
+    <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
+    Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
+        Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Sub" & TestData.UniqueText())
+        Dim screen = String.Format(path, id)
+        Dim marker = "M" & TestData.UniqueText()
+        Dim form = {"FamilyID", id.ToString(), markerField, marker}.Concat(fields.Split("|"c)).ToArray()
+        Site.Post(screen & "Create?parentId=" & id, form)
+
+        Dim tabPage = Site.GetPage("/CaseManagement/Family/" & tab & "/" & id)
+        Assert.Contains(marker, tabPage)
+        Dim rowID = Regex.Match(tabPage, Regex.Escape(screen) & "Edit/(\d+)").Groups(1).Value
+        Assert.NotEqual("", rowID)
+
+        form(3) = marker & "b"
+        Site.Post(screen & "Update/" & rowID & "?parentId=" & id, form)
+        Assert.Contains(marker & "b", Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
+
+        Site.Post(screen & "Delete/" & rowID & "?parentId=" & id)
+        Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
+    End Sub
 End Class
