@@ -163,10 +163,11 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i.idate, i."InvoiceID"
 $$;
 
--- A family member's name: the secondary parent's for a member coded S (tlkpFamilyMember), else the primary's.
+-- A family member's name: the secondary parent's for a member coded B (tlkpFamilyMember: A primary, B secondary,
+-- C child), else the primary's.
 CREATE OR REPLACE FUNCTION "cf_ParentName"("criFamilyID" integer, "criFamilyMemberID" smallint) RETURNS text
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN m."FamilyMemberCode" ILIKE 'S%' THEN concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName")
+    SELECT CASE WHEN m."FamilyMemberCode" = 'B' THEN concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName")
                 ELSE concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName") END
     FROM "tblFamily" f LEFT JOIN "tlkpFamilyMember" m ON m."FamilyMemberID" = "criFamilyMemberID"
     WHERE f."FamilyID" = "criFamilyID"
@@ -303,5 +304,41 @@ CREATE OR REPLACE FUNCTION "GetSQLInformation"()
 RETURNS TABLE ("SQLVersion" text, "DataBaseName" text, "ServerName" text)
 LANGUAGE sql STABLE AS $$
     SELECT version(), current_database()::text, coalesce(host(inet_server_addr()), 'localhost') || ':' || current_setting('port')
+$$;
+
+-- Copies a notice of action (FamilyNOARepository.CopyNOA): a new notice under the next FamilyNOAID, dated today,
+-- entered by the user, not yet printed, with the original's children, schedules and required documents. Returns
+-- the new notice's ID, none when the original is missing.
+CREATE OR REPLACE FUNCTION "FamilyNOA_Copy"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS SETOF integer LANGUAGE plpgsql AS $$
+DECLARE
+    original "tlnkFamilyNOA";
+    newid integer;
+BEGIN
+    SELECT * INTO original FROM "tlnkFamilyNOA" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    IF NOT FOUND THEN RETURN; END IF;
+    newid := "spGetNextID"('FamilyNOAID');
+    INSERT INTO "tlnkFamilyNOA" SELECT (jsonb_populate_record(original, jsonb_build_object('FamilyNOAID', newid,
+        'NOADate', localtimestamp(0), 'Printed', false, 'EntryUserID', "criUserID", 'EntryDate', localtimestamp(0),
+        'UpdateUserID', NULL, 'UpdateDate', NULL))).*;
+    INSERT INTO "tlnkFamilyNOAChildProvider" ("FamilyNOAID", "ChildID", "ProviderID")
+        SELECT newid, "ChildID", "ProviderID" FROM "tlnkFamilyNOAChildProvider" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID")
+        SELECT newid, "ScheduleID" FROM "tlnkFamilyNOAChildSchedule" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOARequiredDocument" ("FamilyNOAID", "RequiredDocumentID")
+        SELECT newid, "RequiredDocumentID" FROM "tlnkFamilyNOARequiredDocument" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    RETURN NEXT newid;
+END
+$$;
+
+-- The required documents a notice asks for (criAssigned 1: those linked to it) or may still ask for (0: the active
+-- ones not linked); the view shows the English or Spanish name by criLanguage.
+CREATE OR REPLACE FUNCTION "FamilyRequestDocumentation_RequiredDocuments"("criFamilyRequestForDocumentationID" integer DEFAULT NULL,
+    "criLanguage" smallint DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpRequiredDocument" LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpRequiredDocument" d
+    WHERE CASE WHEN coalesce("criAssigned", 0) = 1
+               THEN EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID")
+               ELSE NOT d."Inactive" AND NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID") END
 $$;
 RESET check_function_bodies;
