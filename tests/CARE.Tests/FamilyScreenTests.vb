@@ -113,4 +113,43 @@ Public Class FamilyScreenTests
         Site.Post(screen & "Delete/" & rowID & "?parentId=" & id)
         Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
     End Sub
+
+    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, and its
+    ''' reason-for-action form (ZENROVEX approval) shown and saved.</summary>
+    <Fact>
+    Public Sub NoticeIsCreatedCopiedAndItsActionFormSaved()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Assert.Contains("name=""NOAText""", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
+        Dim text = "Notice " & TestData.UniqueText()
+        Dim shown = Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", text, "FamilyNOATypeID", "5")
+        Assert.Contains(text, shown)
+        Dim noaID = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+
+        Dim copied = Site.GetPage("/CaseManagement/FamilyNOA/CopyNOA/" & noaID)
+        Dim copyID = CInt(Regex.Match(copied, """newNOAID"":(\d+)").Groups(1).Value)
+        Assert.NotEqual(noaID, copyID)
+        Dim tab = Site.GetPage("/CaseManagement/Family/NOA/" & id)
+        Assert.Equal(2, Regex.Matches(tab, Regex.Escape(text)).Count)
+
+        Dim form = Site.GetPage("/CaseManagement/FamilyNOA/DisplayActionForm?selectedNOATypeID=0&selectedAction=InitialApproval&DALLAFENFormatID=0&ZENROVEXFormatID=10&parentID=" & id & "&familyNOAID=" & copyID & "&EffectiveDate=03/15/2026")
+        Assert.Contains("name=""ApplicationDate""", form)
+        Dim viewURL = Regex.Match(form, "name=""ViewURL"" value=""([^""]+)""").Groups(1).Value
+        Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
+                  "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
+        Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
+    End Sub
+
+    ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
+    ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
+    <Fact>
+    Public Sub NoticeDatesFollowTheirDayOptions()
+        For Each opt In {"DaysPastNOAAppealDate|14", "DaysPastNOAEffectiveDate|19"}
+            Dim parts = opt.Split("|"c)
+            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = '" & parts(0) & "'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('" & parts(0) & "', '" & parts(1) & "')")
+        Next
+        Assert.Contains("""newAppealDate"":""3/15/2026", Site.GetPage("/CaseManagement/FamilyNOA/RecalculateAppealDate?NOADate=03/01/2026"))
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Assert.Contains("name=""EffectiveDate"" type=""text"" value=""" & Date.Today.AddDays(19).ToString("M/d/yyyy") & """", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
+    End Sub
 End Class
