@@ -152,4 +152,27 @@ Public Class FamilyScreenTests
         Dim id = AddFamily("Noa" & TestData.UniqueText())
         Assert.Contains("name=""EffectiveDate"" type=""text"" value=""" & Date.Today.AddDays(19).ToString("M/d/yyyy") & """", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
     End Sub
+
+    ''' <summary>A payment plan built in the queue over an open invoice and posted: the invoice's balance moves into the
+    ''' plan's monthly payments, and the plan shows on the family's payment plan tab.</summary>
+    <Fact>
+    Public Sub PaymentPlanIsQueuedAndPosted()
+        Dim id = AddFamily("Plan" & TestData.UniqueText())
+        Dim invoice = CInt(Sql("SELECT ""spGetNextID""('InvoiceID')"))
+        Sql("INSERT INTO ""tblARLedger"" (""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"")
+             VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 0, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 0, 1, false)")
+        Assert.Contains(">" & invoice & "<", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/Add?parentId=" & id))
+
+        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
+                  "EffectiveDate", "03/01/2026", "Description", "Test plan", "TotalAmount", "$100.00", "NumberOfPayments", "3", "InvoiceIDs", invoice.ToString())
+        Dim queueID = CInt(Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
+        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID)
+
+        Assert.Equal(0D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""InvoiceID"" = " & invoice)))
+        Assert.Equal("33.3300,33.3300,33.3400", CStr(Sql("SELECT string_agg(""Total""::text, ',' ORDER BY ""InvoiceDate"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND ""Total"" > 0 AND ""InvoiceID"" <> " & invoice)))
+        Dim tab = Site.GetPage("/CaseManagement/Family/PaymentPlan/" & id)
+        Assert.Contains("Test plan", tab)
+        Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
+    End Sub
 End Class

@@ -341,4 +341,102 @@ RETURNS SETOF "tlkpRequiredDocument" LANGUAGE sql STABLE AS $$
                THEN EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID")
                ELSE NOT d."Inactive" AND NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID") END
 $$;
+
+-- Payment plans. A plan's ledger rows (tblARLedger) carry the reference PP<plan ID>: a credit that closes each
+-- invoice the plan takes over, and one new invoice per payment. The transaction type is the one coded PP where the
+-- agency set it up (0 otherwise).
+CREATE OR REPLACE FUNCTION "sfrmFamily_subPaymentPlan_InvoiceBalance"("criPaymentPlanID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criCreationDate" timestamp DEFAULT NULL,
+    "criInvoiceIDList" text DEFAULT NULL, "criNumberOfPayments" integer DEFAULT NULL, "criTotalAmount" numeric DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    ref text := 'PP' || "criPaymentPlanID";
+    ttype integer := coalesce((SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE t."TransactionTypeCode" = 'PP' LIMIT 1), 0);
+    payments integer := greatest(coalesce("criNumberOfPayments", 1), 1);
+    each numeric := round(coalesce("criTotalAmount", 0) / greatest(coalesce("criNumberOfPayments", 1), 1), 2);
+    i integer;
+BEGIN
+    INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ProgramID", "Total",
+                               "TransactionTypeID", "ReferenceNo", "Description", "UserID", "Void")
+    SELECT coalesce("criCreationDate", localtimestamp(0)), "criPaymentPlanID", l."InvoiceID", min(l."InvoiceDate"), "criFamilyID",
+           max(l."ProgramID"), -sum(l."Total"), ttype, ref, 'Moved to payment plan ' || "criPaymentPlanID", "criUserID", false
+    FROM "tblARLedger" l
+    WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void"
+      AND l."InvoiceID"::text = ANY (string_to_array(replace(coalesce("criInvoiceIDList", ''), ' ', ''), ','))
+    GROUP BY l."InvoiceID" HAVING sum(l."Total") <> 0;
+    FOR i IN 1..payments LOOP
+        INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "Total", "TransactionTypeID",
+                                   "ReferenceNo", "Description", "UserID", "Void")
+        VALUES (coalesce("criCreationDate", localtimestamp(0)), "criPaymentPlanID", "spGetNextID"('InvoiceID'),
+                coalesce("criStartDate", localtimestamp(0)) + (i - 1) * interval '1 month', "criFamilyID",
+                CASE WHEN i = payments THEN coalesce("criTotalAmount", 0) - each * (payments - 1) ELSE each END,
+                ttype, ref, format('Payment plan %s: payment %s of %s', "criPaymentPlanID", i, payments), "criUserID", false);
+    END LOOP;
+    RETURN payments;
+END
+$$;
+
+-- Posts a queued payment plan (FamilyPaymentPlanQueueRepository.post): the plan is made from the queue row, its
+-- invoices are moved into it, and the row leaves the queue.
+CREATE OR REPLACE FUNCTION "sinsFamilyPaymentPlan"("criPaymentPlanQueueID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    q "tblFamilyPaymentPlanQueue";
+    planid integer;
+BEGIN
+    SELECT * INTO q FROM "tblFamilyPaymentPlanQueue" WHERE "PaymentPlanQueueID" = "criPaymentPlanQueueID" AND NOT "Void";
+    IF NOT FOUND THEN RETURN 0; END IF;
+    INSERT INTO "tblFamilyPaymentPlan" ("FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount", "NumberOfPayments", "Void")
+    VALUES (q."FamilyID", coalesce(q."CreationDate", localtimestamp(0)), q."EffectiveDate", q."Description", q."TotalAmount", q."NumberOfPayments", false)
+    RETURNING "PaymentPlanID" INTO planid;
+    PERFORM "sfrmFamily_subPaymentPlan_InvoiceBalance"(planid, q."FamilyID", q."EffectiveDate", q."CreationDate", q."InvoiceIDs",
+                                                        q."NumberOfPayments", q."TotalAmount", "criUserID");
+    DELETE FROM "tblFamilyPaymentPlanQueue" WHERE "PaymentPlanQueueID" = q."PaymentPlanQueueID";
+    RETURN planid;
+END
+$$;
+
+-- Activity on a queued plan's invoices since it was queued (ledger rows entered after its entry date): the queue
+-- screen warns before posting over it.
+CREATE OR REPLACE FUNCTION "sfrmFamilyPaymentPlanQueue_FutureActivity"("criFamilyPaymentPlanQueueID" integer DEFAULT NULL)
+RETURNS TABLE ("FutureActivity" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(l.*)::integer FROM "tblFamilyPaymentPlanQueue" q
+    JOIN "tblARLedger" l ON l."FamilyID" = q."FamilyID" AND NOT l."Void"
+        AND l."InvoiceID"::text = ANY (string_to_array(replace(coalesce(q."InvoiceIDs", ''), ' ', ''), ','))
+        AND l."LedgerDate" > coalesce(q."EntryDate", q."CreationDate", '-infinity')
+    WHERE q."PaymentPlanQueueID" = "criFamilyPaymentPlanQueueID"
+$$;
+
+-- A family's payment plans with the invoices each made and what is left to pay on them.
+CREATE OR REPLACE FUNCTION "Family_lstPaymentPlan"("criFamilyID" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "CreationDate" timestamp, "EffectiveDate" timestamp, "Description" text,
+    "TotalAmount" numeric, "InvoiceIDs" text, "ID" integer, "NumberOfPayments" integer, "Balance" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT p."FamilyID", p."CreationDate", p."EffectiveDate", p."Description", p."TotalAmount",
+           (SELECT string_agg(DISTINCT l."InvoiceID"::text, ',') FROM "tblARLedger" l
+            WHERE l."ReferenceNo" = 'PP' || p."PaymentPlanID" AND l."FamilyID" = p."FamilyID" AND l."Total" > 0),
+           p."PaymentPlanID", p."NumberOfPayments",
+           coalesce((SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = p."FamilyID" AND NOT l."Void"
+                     AND l."InvoiceID" IN (SELECT x."InvoiceID" FROM "tblARLedger" x
+                                           WHERE x."ReferenceNo" = 'PP' || p."PaymentPlanID" AND x."Total" > 0)), 0)
+    FROM "tblFamilyPaymentPlan" p
+    WHERE p."FamilyID" = "criFamilyID" AND NOT p."Void"
+$$;
+
+-- The ledger rows of a plan's invoices: its payments due and what was paid on them.
+CREATE OR REPLACE FUNCTION "FamilyPaymentPlan_lstDetail"("criPaymentPlanID" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "TransactionTypeID" integer, "TransactionType" text, "PaymentMethodID" integer,
+    "PaymentMethod" text, "DueDate" text, "TransactionDate" text, "Amount" numeric, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", l."TransactionTypeID", t."TransactionType", l."PaymentMethodID", m."PaymentMethod",
+           to_char(l."InvoiceDate", 'MM/DD/YYYY'), to_char(l."LedgerDate", 'MM/DD/YYYY'), l."Total", pr."ProgramName"
+    FROM "tblARLedger" l
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = l."PaymentMethodID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
+    WHERE NOT l."Void" AND l."InvoiceID" IN (SELECT x."InvoiceID" FROM "tblARLedger" x
+                                            WHERE x."ReferenceNo" = 'PP' || "criPaymentPlanID" AND x."Total" > 0)
+    ORDER BY l."InvoiceDate", l."InvoiceID", l."LedgerID"
+$$;
 RESET check_function_bodies;
