@@ -93,22 +93,23 @@ Public Class FamilyScreenTests
     <InlineData("CaseNumber", "/CaseManagement/FamilyCaseNumber/", "CaseNumber", "StartDate|01/01/2026")>
     <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
     <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
+    <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
         Dim screen = String.Format(path, id)
-        Dim marker = "M" & TestData.UniqueText()
+        Dim marker = "m" & TestData.UniqueText()
         Dim form = {"FamilyID", id.ToString(), markerField, marker}.Concat(fields.Split("|"c)).ToArray()
         Site.Post(screen & "Create?parentId=" & id, form)
 
         Dim tabPage = Site.GetPage("/CaseManagement/Family/" & tab & "/" & id)
         Assert.Contains(marker, tabPage)
-        Dim rowID = Regex.Match(tabPage, Regex.Escape(screen) & "Edit/(\d+)").Groups(1).Value
+        Dim rowID = Regex.Match(tabPage, "/Edit(?:/|\?id=)(\d+)").Groups(1).Value
         Assert.NotEqual("", rowID)
 
-        form(3) = marker & "b"
+        form(3) = "b" & marker
         Site.Post(screen & "Update/" & rowID & "?parentId=" & id, form)
-        Assert.Contains(marker & "b", Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
+        Assert.Contains("b" & marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
 
         Site.Post(screen & "Delete/" & rowID & "?parentId=" & id)
         Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
@@ -174,5 +175,22 @@ Public Class FamilyScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Family/PaymentPlan/" & id)
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
+    End Sub
+
+    ''' <summary>Certification and eligibility dates: a certification that stops before it starts is refused, and so is
+    ''' an eligibility the family already holds; valid ones are saved.</summary>
+    <Fact>
+    Public Sub CertificationAndEligibilityDatesAreChecked()
+        Dim id = AddFamily("Cert" & TestData.UniqueText())
+        Dim refused = Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1", "CertStartDate", "05/01/2026", "CertStopDate", "04/01/2026")
+        Assert.Contains("Certification stop date must be on or after certification start date.", refused)
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1", "CertStartDate", "01/01/2026", "CertStopDate", "12/31/2026")
+        Assert.Contains("value=""12/31/2026""", Site.GetPage("/CaseManagement/Family/CaseInformation/" & id))
+
+        Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Test eligibility', 'TE') RETURNING ""EligibilityID"""))
+        Dim path = "/CaseManagement/Family/" & id & "/Eligibility/Create"
+        Assert.Contains("Stop date must be on or after start date.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "02/01/2026", "StopDate", "01/01/2026"))
+        Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
     End Sub
 End Class

@@ -439,4 +439,26 @@ LANGUAGE sql STABLE AS $$
                                             WHERE x."ReferenceNo" = 'PP' || "criPaymentPlanID" AND x."Total" > 0)
     ORDER BY l."InvoiceDate", l."InvoiceID", l."LedgerID"
 $$;
+
+-- Paid attendance (tblAttendanceHistory) of the family's children after a termination date: the case information
+-- screen refuses a termination date that payments already follow. Listed with the unreached procedures; every case
+-- information save runs it.
+CREATE OR REPLACE FUNCTION "sfrmFamily_ValidateTermDateCascade"("criFamilyID" integer DEFAULT NULL, "criTermDate" timestamp DEFAULT NULL)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblAttendanceHistory" a JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    WHERE c."FamilyID" = "criFamilyID" AND "criTermDate" IS NOT NULL AND a."AttendanceDate" > "criTermDate"
+$$;
+
+-- The contacts of a family's service needs (FamilyServiceNeedController), each with its communication type and the
+-- name of the need it belongs to.
+CREATE OR REPLACE FUNCTION "FamilyServiceNeed_lstContacts"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "ContactName" text, "PhoneNumber" text, "Extension" text, "CommType" text, "Description" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."FamilyServiceNeedContactsID", c."ContactName", c."PhoneNumber", c."Extension", t."CommType", n."Name"
+    FROM "tlnkFamilyServiceNeedContacts" c
+    JOIN "tblFamilyServiceNeed" n ON n."FamilyServiceNeedID" = c."FamilyServiceNeedID"
+    LEFT JOIN "tlkpCommunicationType" t ON t."CommTypeID" = c."CommTypeID"
+    WHERE n."FamilyID" = "criFamilyID"
+    ORDER BY n."FamilyServiceNeedID", c."FamilyServiceNeedContactsID"
+$$;
 RESET check_function_bodies;
