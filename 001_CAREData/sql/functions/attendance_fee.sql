@@ -357,19 +357,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 3, 4
 $$;
 
--- Written here because every attendance and fee check reaches it (SecurityValidator.CheckUserDataRestrictionRights):
--- the user's rights on a family as restricted by the providers its children are scheduled with. One row always;
--- each right is 0 when a provider-security row of the user for one of those providers withholds it, 1 when such
--- rows grant it, NULL when the user has no such rows.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN (
-        SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- Attendance sheets (tblTimeSheet): the programs and providers of a child's schedules over the days; with no child,
 -- every active program (and no provider).
 CREATE OR REPLACE FUNCTION "NewTimeSheet_Program"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
@@ -482,7 +469,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1, 2, 7
 $$;
 
--- Family fee calculations (the spCalc options that are the family fee part's): 3 fees for the fee entry screen
+-- Family fee calculations (spCalc, in payment.sql, hands its options other than 1 here): 3 fees for the fee entry screen
 -- (tblFamilyFeeResult), 4 adjustments of posted fees (tblFamilyFeeAdjustmentResult: the fee the schedules give now
 -- against the fee posted for the same child, program and days), 5 projections (tblFamilyFeeProjectionResult).
 -- Each replaces the user's earlier results for the criteria. Returns the rows written.
@@ -546,21 +533,6 @@ BEGIN
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END
-$$;
-
--- spCalc as the family fee screens call it (same parameters as the provider payment part's, which computes option 1
--- there): options 3 to 5 are spCalc_FamilyFee's.
-CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
-    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
-    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
-    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
-    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
-    "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
-LANGUAGE sql AS $$
-    SELECT CASE WHEN "criOption" IN (3, 4, 5) THEN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID",
-        "criProgramID", "criProgramGroupID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID",
-        "criPreviouslyBilled") ELSE 0 END
 $$;
 
 -- Fee entry (tblFamilyFeeResult): clear, list by family, duplicate check, division check, submit to the queue.

@@ -67,13 +67,16 @@ CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug"
     "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
-    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" boolean DEFAULT NULL,
+    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
     "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
 LANGUAGE plpgsql AS $$
 DECLARE
     n integer := 0;
 BEGIN
-    IF coalesce("criOption", 1) <> 1 THEN RETURN 0; END IF;
+    IF coalesce("criOption", 1) <> 1 THEN
+        RETURN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID", "criProgramID", "criProgramGroupID",
+            "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID", "criPreviouslyBilled");
+    END IF;
     DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = "criUserID"
         AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
         AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID");
