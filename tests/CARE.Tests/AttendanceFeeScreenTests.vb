@@ -1,0 +1,232 @@
+Imports System.Net
+Imports System.Text.RegularExpressions
+
+''' <summary>
+''' The attendance tracking and family fee screens (J076-J085) run over HTTP as a user runs them, each on its own
+''' family, child and provider (AttendanceFeeData).
+''' </summary>
+<Collection("Site")>
+Public Class AttendanceFeeScreenTests
+    Private ReadOnly Site As SiteFixture
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+    End Sub
+
+    ''' <summary>The fields a page's first form posts: inputs with their values (checkboxes when checked) and each
+    ''' select's chosen option.</summary>
+    Private Shared Function FormFields(page As String) As String()
+        Dim form = Regex.Match(page, "<form[^>]*>(.*?)</form>", RegexOptions.Singleline).Groups(1).Value
+        Dim fields As New List(Of String)
+        For Each m As Match In Regex.Matches(form, "<input([^>]*)/?>")
+            Dim name = Regex.Match(m.Groups(1).Value, "name=""([^""]*)""").Groups(1).Value
+            If name = "" OrElse (m.Value.Contains("type=""checkbox""") AndAlso Not m.Value.Contains("checked")) Then Continue For
+            fields.Add(name) : fields.Add(WebUtility.HtmlDecode(Regex.Match(m.Groups(1).Value, "value=""([^""]*)""").Groups(1).Value))
+        Next
+        For Each m As Match In Regex.Matches(form, "<select name=""([^""]*)"">(.*?)</select>", RegexOptions.Singleline)
+            Dim chosen = Regex.Match(m.Groups(2).Value, "<option value=""([^""]*)"" selected")
+            fields.Add(m.Groups(1).Value) : fields.Add(If(chosen.Success, chosen, Regex.Match(m.Groups(2).Value, "<option value=""([^""]*)""")).Groups(1).Value)
+        Next
+        Return fields.ToArray()
+    End Function
+
+    Private Shared Function Value(page As String, id As String) As String
+        Return Regex.Match(page, "id=""" & id & """>([^<]*)<").Groups(1).Value
+    End Function
+
+    Private Function March(d As AttendanceFeeData) As String()
+        Return {"ChildID", d.ChildID, "ProviderID", d.ProviderID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "View", "1", "AttView", "1"}
+    End Function
+
+    Private Function Count(sql As String, ParamArray args() As Object) As Integer
+        Return CInt(AttendanceFeeData.Scalar(sql, args))
+    End Function
+
+    <Fact>
+    Public Sub J076_MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
+        Dim d As New AttendanceFeeData
+        Assert.Contains("name=""StartDate""", Site.GetPage("/AttendanceTracking/AttendanceEntry/Index?AttendanceView=1"))
+        Assert.Contains("""isValidRights"":1", Site.Post("/AttendanceTracking/AttendanceEntry/CalculateAttendance", March(d)))
+        Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
+        Assert.Equal(31, Regex.Matches(grid, "class=""day""").Count)
+        Assert.Equal(21, Regex.Matches(grid, "name=""TimeIn_").Count)
+        Assert.Contains("""success"":""False""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
+        Assert.Equal(105D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendance"" WHERE ""ChildID"" = @p0", d.ChildID))
+
+        Site.Post("/AttendanceTracking/AttendanceEntry/CalculateAttendance", March(d))
+        grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
+        Assert.Contains("""success"":""-1""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
+    End Sub
+
+    <Fact>
+    Public Sub J077_SubmittedAttendanceIsFoundInHistoryAndDeleted()
+        Dim d As New AttendanceFeeData
+        AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
+                                  d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Dim history = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025")
+        Assert.Equal("105", Value(history, "total"))
+        Dim deleteForm = Regex.Match(history, "<form method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
+        Assert.Contains("""success"":true", Site.Post(deleteForm.Groups(1).Value, FormFields(deleteForm.Value)))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID))
+    End Sub
+
+    <Fact>
+    Public Sub J078_AnAttendanceSheetIsCreatedWithItsFirstStatus()
+        Dim d As New AttendanceFeeData
+        Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")
+        Assert.Contains("name=""ProgramID""", page)
+        Dim status = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tlkpTimeSheetStatus"" (""TimeSheetStatus"",""TimeSheetStatusCode"",""TimeSheetStatusInactive"") VALUES ('Received','R',false) RETURNING ""TimeSheetStatusID"""))
+        Dim answer = Site.Post("/AttendanceTracking/AttendanceSheet/CreateAttendanceSheet", "UserID", "1", "DateCreated", Date.Today.ToString("MM/dd/yyyy"),
+                               "ChildID", d.ChildID, "ProviderID", d.ProviderID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "ProgramID", d.ProgramID, "AttendanceSheetStatusID", status)
+        Dim sheet = CInt(Regex.Match(answer, """id"":(\d+)").Groups(1).Value)
+        Assert.Equal(d.ChildID, CInt(AttendanceFeeData.Scalar("SELECT ""ChildID"" FROM ""tblTimeSheet"" WHERE ""TimeSheetID"" = @p0", sheet)))
+        Assert.Equal(1, Count("SELECT count(*) FROM ""tlnkTimeSheetTimeSheetStatus"" WHERE ""TimeSheetID"" = @p0 AND ""TimeSheetStatusID"" = @p1", sheet, status))
+    End Sub
+
+    <Fact>
+    Public Sub J079_ASheetStatusIsLoggedWithAControlNumberAndFoundBySearch()
+        Dim d As New AttendanceFeeData
+        Dim sheet = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tblTimeSheet"" (""ChildID"",""ProviderID"",""StartDate"",""StopDate"",""DateCreated"",""UserID"") VALUES (@p0,@p1,'2025-03-01','2025-03-31',now(),1) RETURNING ""TimeSheetID""", d.ChildID, d.ProviderID))
+        Dim page = Site.Post("/AttendanceTracking/AttendanceSheetStatusEntry/Create", "AttendanceSheetID", sheet, "AttendanceSheetStatusID", "1", "StatusDate", "03/05/2025", "ControlNumber", "4711")
+        Assert.Contains($"for sheet {sheet} on 3/5/2025", page)
+        Assert.Equal(4711, CInt(AttendanceFeeData.Scalar("SELECT ""ControlNumber"" FROM ""tblTimeSheet"" WHERE ""TimeSheetID"" = @p0", sheet)))
+        Assert.Contains($"<td>{sheet}</td>", Site.GetPage($"/AttendanceTracking/AttendanceSheetStatusEntry/Search?ChildID={d.ChildID}&Month=3&Year=2025"))
+    End Sub
+
+    <Fact>
+    Public Sub J082_FeesAreCalculatedEditedSubmittedToTheQueueAndADuplicateFlagged()
+        Dim d As New AttendanceFeeData
+        Dim criteria As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "PreviouslyBilled", "2"}
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeEntry/Calculate", criteria))
+        Dim summary = Site.GetPage($"/FamilyFee/FamilyFeeEntry/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
+        Assert.Equal("84.00", Value(summary, "grandtotal"))
+        Dim line = CInt(AttendanceFeeData.Scalar("SELECT ""ResultID"" FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Dim edit = Site.GetPage($"/FamilyFee/FamilyFeeEntry/Edit?familyFeeEntryID={line}")
+        Dim fields = FormFields(edit)
+        fields(Array.IndexOf(fields, "Total") + 1) = "90.00"
+        Assert.Equal("90.00", Value(Site.Post("/FamilyFee/FamilyFeeEntry/Update", fields), "total"))
+        Site.Post("/FamilyFee/FamilyFeeEntry/Submit", criteria)
+        Assert.Equal(90D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
+        Site.Post("/FamilyFee/FamilyFeeEntry/Calculate", criteria)
+        Assert.Contains("""duplicate"":true", Site.Post("/FamilyFee/FamilyFeeEntry/CheckDuplicate", criteria))
+    End Sub
+
+    <Fact>
+    Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
+        Dim d As New AttendanceFeeData
+        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
+                                  d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Assert.Equal("84.00", Value(Site.GetPage($"/FamilyFee/FamilyFeeQueue/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025"), "grandtotal"))
+        Site.Post("/FamilyFee/FamilyFeeQueue/Submit", "DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025")
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Assert.Equal(84D, d.Balance())
+        Assert.Equal(New Date(2025, 4, 1), CDate(AttendanceFeeData.Scalar("SELECT ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
+    End Sub
+
+    <Fact>
+    Public Sub J080_ACashReceiptIsAppliedToTheInvoicePostedAndPrinted()
+        Dim d As New AttendanceFeeData
+        Dim invoice = d.PostMarchFees()
+        Dim payment = CInt(AttendanceFeeData.Scalar("SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = 'P'"))
+        Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "CK" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", payment,
+                       "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
+        Assert.Contains("name=""transactionAmount""", Site.GetPage("/FamilyFee/CashReceiptEntry/Index"))
+        Assert.Contains("""amountRemaining"":0", Site.Post("/FamilyFee/CashReceiptEntry/AutoApply", receipt))
+        Dim invoices = Site.GetPage("/FamilyFee/CashReceiptEntry/ShowDetail?" & SiteFixture.Form(receipt))
+        Assert.Equal("$84.00", Value(invoices, "due"))
+        Assert.Equal("$60.00", Value(invoices, "applied"))
+        Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", "1", "UserID", "1")
+        Assert.Equal(24D, d.Balance())
+        Assert.Equal(-60D, CDec(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""tblARLedger"" WHERE ""InvoiceID"" = @p0 AND ""ReferenceNo"" = @p1", invoice, "CK" & d.FamilyID)))
+        Assert.Contains("<h2>Print Receipts</h2>", Site.GetPage("/FamilyFee/CashReceiptEntry/Print?UserID=1"))
+    End Sub
+
+    <Fact>
+    Public Sub J081_AnAdjustmentForAChangedIncomeIsCalculatedAndPosted()
+        Dim d As New AttendanceFeeData
+        d.PostMarchFees()
+        d.SetIncome(5000)
+        Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria))
+        Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
+        Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria)
+        Assert.Equal(189D, d.Balance())
+    End Sub
+
+    <Fact>
+    Public Sub J083_APostedTransactionIsVoidedFromHistory()
+        Dim d As New AttendanceFeeData
+        Dim invoice = d.PostMarchFees()
+        Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
+        Dim summary = Site.GetPage(search)
+        Assert.Equal("84", Value(summary, "balance"))
+        Dim voidForm = Regex.Match(summary, "<form method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
+        Assert.Equal("0", Value(Site.GetPage(search), "balance"))
+        Assert.Equal(0D, d.Balance())
+    End Sub
+
+    <Fact>
+    Public Sub J084_ProjectedFeesListOverADateRange()
+        Dim d As New AttendanceFeeData
+        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 5, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1)",
+                                  d.FamilyID, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
+        Assert.Equal("84.00", Value(page, "linestotal"))
+    End Sub
+End Class
+
+''' <summary>The calculations the attendance and fee screens rest on, run through the procedures as the repositories call them.</summary>
+Public Class AttendanceFeeCalculationTests
+
+    <Fact>
+    Public Sub AttendanceDefaultsToTheScheduledDaysAndCountsUnexcusedAbsencesInTheFiscalYear()
+        Dim d As New AttendanceFeeData(7)
+        Assert.Equal(31, CInt(AttendanceFeeData.Scalar("SELECT ""AttendanceEntry_Default""(@p0, @p1, NULL, @p2, @p3)", d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)))
+        Assert.Equal(21L, AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblAttendanceDetail"" x JOIN ""tblAttendance"" a ON a.""AttendanceID"" = x.""AttendanceID"" WHERE a.""ChildID"" = @p0", d.ChildID))
+        Assert.Equal(147D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendance"" WHERE ""ChildID"" = @p0", d.ChildID)))
+        ' An unexcused (UP) absence already on file in the fiscal year, one of another type, and one before 1 July.
+        Dim up = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Unexcused','UP',false,false) RETURNING ""AbsenceTypeID"""))
+        Dim sick = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Sick','S',true,false) RETURNING ""AbsenceTypeID"""))
+        AttendanceFeeData.Execute("INSERT INTO ""tblChildAbsence"" (""AbsenceTypeID"",""ChildID"",""AbsenceStartDate"",""AbsenceStopDate"") VALUES (@p1,@p0,'2025-02-03','2025-02-04'),(@p2,@p0,'2025-02-10','2025-02-10'),(@p1,@p0,'2024-06-28','2024-06-28')", d.ChildID, up, sick)
+        Assert.Equal(3, CInt(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""AttendanceEntry_ValidateUnexcused""(@p0, @p1, @p2)", d.ChildID, New Date(2025, 3, 5), up)))
+        Assert.Equal(2, CInt(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""AttendanceEntry_ValidateUnexcused""(@p0, @p1, @p2)", d.ChildID, New Date(2025, 3, 5), sick)))
+        ' Hours on a day the child is absent fail the logic check.
+        AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_Absence""(@p0, @p1, @p2)", d.ChildID, New Date(2025, 3, 5), sick)
+        Assert.Equal(New Date(2025, 3, 5), CDate(AttendanceFeeData.Scalar("SELECT ""AttendanceDate"" FROM ""AttendanceEntryValidate""(@p0, @p1, @p2, @p3)", d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)))
+    End Sub
+
+    Private Shared Function MarchFee(d As AttendanceFeeData) As Object()
+        Return AttendanceFeeData.Row("SELECT ""Rate"", ""Units"", ""Total"" FROM ""FamilyFee_Compute""(@p0, NULL, NULL, NULL, NULL, NULL, NULL, @p1, @p2)", d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+    End Function
+
+    <Fact>
+    Public Sub TheFeeTakesTheIncomeBracketAndTheFullOrPartTimeRateAndNothingWhenWaived()
+        Dim partTime As New AttendanceFeeData(5), fullTime As New AttendanceFeeData(6)
+        Assert.Equal({4D, 21D, 84D}, MarchFee(partTime).Select(Function(v) CDec(v)).ToArray())
+        Assert.Equal({8D, 21D, 168D}, MarchFee(fullTime).Select(Function(v) CDec(v)).ToArray())
+        partTime.SetIncome(2999)
+        Assert.Null(MarchFee(partTime))
+        fullTime.SetIncome(5000)
+        Assert.Equal(378D, CDec(MarchFee(fullTime)(2)))
+        AttendanceFeeData.Execute("UPDATE ""tblFamily"" SET ""WaiveFee"" = true WHERE ""FamilyID"" = @p0", fullTime.FamilyID)
+        Assert.Null(MarchFee(fullTime))
+    End Sub
+
+    <Fact>
+    Public Sub AReceiptIsAppliedToTheOldestInvoicesFirstAndPostedAgainstThem()
+        Dim d As New AttendanceFeeData
+        Dim march = d.PostMarchFees()
+        AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""StopDate"" = '2025-04-30' WHERE ""ScheduleID"" = @p0", d.ScheduleID)
+        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => '2025-04-01', ""criStopDate"" => '2025-04-30', ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1), ""spAR_InsertLedger""(""criFamilyID"" => @p0, ""criInvoiceDate"" => '2025-05-01')", d.FamilyID)
+        Dim april = CInt(AttendanceFeeData.Scalar("SELECT max(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Assert.Equal(172D, d.Balance()) ' 84 for March, 22 April weekdays at 4
+        AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', 1, NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
+        Dim applied = AttendanceFeeData.Row("SELECT sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p1), sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p2) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0", d.FamilyID, march, april)
+        Assert.Equal({84D, 16D}, {CDec(applied(0)), CDec(applied(1))})
+        Assert.Equal(0D, CDec(AttendanceFeeData.Scalar("SELECT * FROM ""sfrmCashReceiptEntry_TransactionAmountRemaining""(@p0, @p1, 100)", d.FamilyID, "R" & d.FamilyID)))
+        AttendanceFeeData.Execute("SELECT ""spAR_InsertReceipt""(NULL, 1)")
+        Assert.Equal(72D, d.Balance())
+    End Sub
+End Class
