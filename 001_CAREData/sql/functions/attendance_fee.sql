@@ -1092,3 +1092,51 @@ BEGIN
     RETURN n;
 END
 $$;
+
+-- Cash receipt quick picks: the programs, and the providers, of the family's children's schedules (with criInvoiceID,
+-- the providers of that invoice's lines); criDisplayIDs adds the IDs to the names shown.
+CREATE OR REPLACE FUNCTION "CashReceiptProgram"("criFamilyID" integer DEFAULT NULL, "criProgramFilter" text DEFAULT NULL,
+    "criDisplayIDs" boolean DEFAULT NULL)
+RETURNS TABLE ("SortNumber" integer, "ProgramName" text, "ProgramCode" text, "ChildName" text, "ChildAge" numeric,
+    "ProgramID" integer, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (row_number() OVER (ORDER BY c."LastName", c."FirstName", p."ProgramName"))::integer,
+           p."ProgramName" || CASE WHEN "criDisplayIDs" THEN ' (' || p."ProgramID" || ')' ELSE '' END, p."ProgramCode",
+           c."FirstName" || ' ' || c."LastName", round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1),
+           p."ProgramID", min(s."StartDate"), max(s."StopDate")
+    FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+    JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    WHERE c."FamilyID" = "criFamilyID" AND (nullif("criProgramFilter", '') IS NULL
+          OR p."ProgramName" ILIKE '%' || "criProgramFilter" || '%' OR p."ProgramCode" ILIKE '%' || "criProgramFilter" || '%')
+    GROUP BY c."ChildID", c."FirstName", c."LastName", c."BirthDate", p."ProgramID", p."ProgramName", p."ProgramCode"
+$$;
+
+CREATE OR REPLACE FUNCTION "CashReceiptProvider"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+    "criDisplayIDs" boolean DEFAULT NULL)
+RETURNS TABLE ("SortNumber" integer, "ChildName" text, "ChildAge" numeric, "ProviderID" integer, "ProgramCode" text,
+    "ProviderName" text, "StartDate" timestamp, "StopDate" timestamp, "Display_PVName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (row_number() OVER (ORDER BY v."ProviderName", c."LastName"))::integer, c."FirstName" || ' ' || c."LastName",
+           round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1), v."ProviderID",
+           string_agg(DISTINCT p."ProgramCode", ', '), v."ProviderName", min(s."StartDate"), max(s."StopDate"),
+           v."ProviderName" || CASE WHEN "criDisplayIDs" THEN ' (' || v."ProviderID" || ')' ELSE '' END
+    FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" JOIN "tblProvider" v ON v."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID" LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    WHERE c."FamilyID" = "criFamilyID" AND (coalesce("criInvoiceID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblARLedger" l
+          WHERE l."InvoiceID" = "criInvoiceID" AND l."ProviderID" = v."ProviderID" AND l."ChildID" = c."ChildID"))
+    GROUP BY c."ChildID", c."FirstName", c."LastName", c."BirthDate", v."ProviderID", v."ProviderName"
+$$;
+
+-- The months a schedule was billed in: family fee invoices (tblARLedger) and provider payments (tblAPLedger).
+CREATE OR REPLACE FUNCTION "ScheduleInvoiceList"("criScheduleID" integer DEFAULT NULL)
+RETURNS TABLE ("Invoice_Issue_Date" text, "Report_Month" text, "Report_Year" integer, "InvoiceDate" timestamp,
+    "ReportDate" timestamp, "Type" text)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(x.issued, 'MM/DD/YYYY'), to_char(x.month, 'FMMonth'), extract(year FROM x.month)::integer, x.issued, x.month, x.kind
+    FROM (SELECT DISTINCT l."InvoiceDate" AS issued, date_trunc('month', l."StartDate") AS month, 'Family Fee' AS kind
+          FROM "tblARLedger" l WHERE l."ScheduleID" = "criScheduleID" AND NOT l."Void" AND l."StartDate" IS NOT NULL
+          UNION
+          SELECT DISTINCT l."LedgerDate", date_trunc('month', l."StartDate"), 'Provider Payment'
+          FROM "tblAPLedger" l WHERE l."ScheduleID" = "criScheduleID" AND l."StartDate" IS NOT NULL) x
+    ORDER BY x.month DESC, x.kind
+$$;
