@@ -1,0 +1,13 @@
+<%@ Page Title="New fee line" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>New fee line</h2>
+    <%= Html.ValidationSummary() %>
+    <%-- Create binds the line's own property names (TryUpdateModel), for the family given. --%>
+    <form method="post" action="<%= Url.Action("Create") %>">
+        <input type="hidden" name="familyID" value="<%= If(ViewData("FamilyID"), Model.FamilyID) %>" />
+        <% For Each f In {"ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
+        <label><%= f %> <input name="<%= f %>" value="<%= Request(f) %>" /></label>
+        <% Next %>
+        <input type="submit" value="Add" />
+    </form>
+</asp:Content>
