@@ -169,21 +169,21 @@ LANGUAGE sql AS $$
 $$;
 
 -- The families still to move (not yet assigned) and those moved to the new specialist in this session.
-CREATE OR REPLACE FUNCTION "SpecialistTransferList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
+CREATE OR REPLACE FUNCTION "SpecialistTransferFamilies"(userID integer, typeID integer, assigned boolean)
 RETURNS TABLE ("ID" integer, "Name" text)
 LANGUAGE sql STABLE AS $$
     SELECT t."FamilyID", concat_ws(', ', f."PrimaryLastName", f."PrimaryFirstName") FROM "tblSpecialistTransfer" t
     JOIN "tblFamily" f ON f."FamilyID" = t."FamilyID"
-    WHERE t."UserID" = "criUserID" AND NOT t."Assigned" AND t."TypeID" = coalesce("criTypeID", 1) ORDER BY 2
+    WHERE t."UserID" = userID AND t."Assigned" = assigned AND t."TypeID" = coalesce(typeID, 1) ORDER BY 2
 $$;
+
+CREATE OR REPLACE FUNCTION "SpecialistTransferList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "Name" text)
+LANGUAGE sql STABLE AS $$ SELECT * FROM "SpecialistTransferFamilies"("criUserID", "criTypeID", false) $$;
 
 CREATE OR REPLACE FUNCTION "SpecialistAssignedList"("criUserID" integer DEFAULT NULL, "criTypeID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Name" text)
-LANGUAGE sql STABLE AS $$
-    SELECT t."FamilyID", concat_ws(', ', f."PrimaryLastName", f."PrimaryFirstName") FROM "tblSpecialistTransfer" t
-    JOIN "tblFamily" f ON f."FamilyID" = t."FamilyID"
-    WHERE t."UserID" = "criUserID" AND t."Assigned" AND t."TypeID" = coalesce("criTypeID", 1) ORDER BY 2
-$$;
+LANGUAGE sql STABLE AS $$ SELECT * FROM "SpecialistTransferFamilies"("criUserID", "criTypeID", true) $$;
 
 -- Moves the listed families (comma-separated IDs) from one specialist to the other.
 CREATE OR REPLACE FUNCTION "TransferSpecialist_Transfer"("criSpecialistFrom" integer DEFAULT NULL, "criSpecialistTo" integer DEFAULT NULL,
@@ -457,4 +457,69 @@ LANGUAGE sql AS $$
     SELECT "spComplianceTaskBatch_CARENet"("criDivisionID", "criComplianceTaskID", "criComplianceTypeID"::text, "criSpecialistID",
         "criDueDate", "criTermDenied", "criEffectiveDate", "criScheduleDateFrom", "criScheduleDateTo", "criProviderID",
         "criProviderTypeID", "criSpecialistAssignedID", "criUserID")
+$$;
+
+-- "View update activity" of a record (SecureRepository.ViewUpdateActivity): who entered and last updated the row of
+-- criTable whose criField is criID (its EntryUserID/EntryDate/UpdateUserID/UpdateDate, where the table has them), and
+-- the latest audit log entry for that record (tblAuditLog's column of the same name).
+CREATE OR REPLACE FUNCTION "ViewActivity"("criTable" text DEFAULT NULL, "criField" text DEFAULT NULL, "criID" integer DEFAULT NULL)
+RETURNS TABLE ("InsertUser" text, "EntryDate" timestamp, "UpdateUser" text, "UpdateDate" timestamp, "AuditDate" timestamp,
+    "AuditUser" text, "AuditDetail" text)
+LANGUAGE plpgsql STABLE AS $$
+DECLARE
+    r jsonb;
+BEGIN
+    EXECUTE format('SELECT to_jsonb(t) FROM %I t WHERE %I = $1', "criTable", "criField") INTO r USING "criID";
+    IF r IS NULL THEN RETURN; END IF;
+    RETURN QUERY
+    SELECT (SELECT concat_ws(' ', u."FirstName", u."LastName") FROM "tlkpUser" u WHERE u."UserID" = (r->>'EntryUserID')::integer),
+           (r->>'EntryDate')::timestamp,
+           (SELECT concat_ws(' ', u."FirstName", u."LastName") FROM "tlkpUser" u WHERE u."UserID" = (r->>'UpdateUserID')::integer),
+           (r->>'UpdateDate')::timestamp,
+           a."AuditLogDate", concat_ws(' ', au."FirstName", au."LastName"), a."AuditLogDetail"
+    FROM (SELECT 1) one
+    LEFT JOIN LATERAL (SELECT l.* FROM "tblAuditLog" l WHERE to_jsonb(l)->>"criField" = "criID"::text
+                       ORDER BY l."AuditLogDate" DESC, l."AuditLogID" DESC LIMIT 1) a ON true
+    LEFT JOIN "tlkpUser" au ON au."UserID" = a."UserID";
+END
+$$;
+
+-- The latest audited change of a schedule's details: a detail that gives the new values, then "PRIOR" and the old.
+CREATE OR REPLACE FUNCTION "ViewActivity_ScheduleDetail"("criID" integer DEFAULT NULL)
+RETURNS TABLE ("AuditLogDate" timestamp, "Action" text, "Detail" text, "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."AuditLogDate", a."AuditLogAction", l."AuditLogDetail", u."FirstName", u."LastName"
+    FROM "tblAuditLog" l
+    JOIN "tlkpAuditLogItem" i ON i."AuditLogItemID" = l."AuditLogItemID" AND i."CARENETEntityName" = 'ScheduleDetail'
+    JOIN "tlkpAuditLogAction" a ON a."AuditLogActionID" = l."AuditLogActionID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+    WHERE l."ScheduleID" = "criID" AND l."AuditLogDetail" LIKE '%PRIOR%'
+    ORDER BY l."AuditLogDate" DESC, l."AuditLogID" DESC LIMIT 1
+$$;
+
+-- Family fees on a new fee schedule: each family active on criEffectiveDate whose latest income/fee history row
+-- began before it gets a new row from that date with the same income and size, ranked on the fee schedule
+-- (tsysFamilyFee) in effect then: the schedule row of its size with the highest income not above its own.
+CREATE OR REPLACE FUNCTION "spUpdateFamilyFees"("criEffectiveDate" timestamp DEFAULT NULL) RETURNS void
+LANGUAGE sql AS $$
+    WITH schedule AS (
+        SELECT max(s."EffectiveDate") AS "EffectiveDate" FROM "tsysFamilyFee" s WHERE s."EffectiveDate" <= "criEffectiveDate"
+    ), latest AS (
+        SELECT DISTINCT ON (h."FamilyID") h.* FROM "tblFamilyIncomeFeeHistory" h JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+        WHERE h."EffectiveDate" <= "criEffectiveDate" AND (f."TermDate" IS NULL OR f."TermDate" >= "criEffectiveDate")
+        ORDER BY h."FamilyID", h."EffectiveDate" DESC, h."IncomeFeeID" DESC
+    )
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "FoodProgramCertDate",
+        "Rank", "Size", "Percentile", "IncomeTotal", "FamilyFeeType", "FoodProgramSize", "FoodProgramIncomeTotal", "WaiveFee",
+        "WaiveFoodProgramEligibility", "EntryUserID", "EntryDate", "InitialStateMedian", "NewFamilyFeeSchedule", "FamilyFeeScheduleDate",
+        "Report801Aand801BSize")
+    SELECT l."FamilyID", l."IncomeAssessment", "criEffectiveDate", "criEffectiveDate", l."FoodProgramCertDate", r."Rank", l."Size",
+        r."Percentile", l."IncomeTotal", l."FamilyFeeType", l."FoodProgramSize", l."FoodProgramIncomeTotal", l."WaiveFee",
+        l."WaiveFoodProgramEligibility", nullif(current_setting('care.user_id', true), '')::integer, localtimestamp,
+        l."InitialStateMedian", true, sc."EffectiveDate", l."Report801Aand801BSize"
+    FROM latest l CROSS JOIN schedule sc
+    CROSS JOIN LATERAL (SELECT s."Rank", s."Percentile" FROM "tsysFamilyFee" s
+                        WHERE s."EffectiveDate" = sc."EffectiveDate" AND s."FamilySize" = l."Size" AND s."FamilyIncome" <= coalesce(l."IncomeTotal", 0)
+                        ORDER BY s."FamilyIncome" DESC LIMIT 1) r
+    WHERE l."EffectiveDate" < "criEffectiveDate"
 $$;
