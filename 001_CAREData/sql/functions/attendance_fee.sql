@@ -1140,3 +1140,24 @@ LANGUAGE sql STABLE AS $$
           FROM "tblAPLedger" l WHERE l."ScheduleID" = "criScheduleID" AND l."StartDate" IS NOT NULL) x
     ORDER BY x.month DESC, x.kind
 $$;
+
+-- Written here because cash receipt entry's invoice lines need it: an invoice's lines (program, provider; 0 for all)
+-- with their posted balance, what other unposted receipts apply to them, and whether the receipt applies to them.
+CREATE OR REPLACE FUNCTION "CashReceiptEntry_InvoiceDetail"("criInvoiceID" integer DEFAULT NULL, "criReferenceNumber" text DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "InvoiceDate" timestamp, "ProgramID" integer, "ProgramName" text, "InvoiceBalance" numeric,
+    "UnpostedBalance" numeric, "ProviderID" integer, "ProviderName" text, "Description" text, "AppliedToInvoiceDetail" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", min(l."InvoiceDate"), l."ProgramID", p."ProgramName", sum(l."Total"),
+           coalesce((SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID"
+                     AND r."ProgramID" = coalesce(l."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM l."ProviderID"
+                     AND r."ReferenceNo" IS DISTINCT FROM "criReferenceNumber"), 0),
+           l."ProviderID", v."ProviderName", string_agg(DISTINCT l."Description", ', '),
+           EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID" AND r."ReferenceNo" = "criReferenceNumber"
+                   AND r."ProgramID" = coalesce(l."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM l."ProviderID")
+    FROM "tblARLedger" l LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID" LEFT JOIN "tblProvider" v ON v."ProviderID" = l."ProviderID"
+    WHERE l."InvoiceID" = "criInvoiceID" AND NOT l."Void"
+      AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID") AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+    GROUP BY l."InvoiceID", l."ProgramID", p."ProgramName", l."ProviderID", v."ProviderName"
+    ORDER BY p."ProgramName", v."ProviderName"
+$$;
