@@ -139,7 +139,11 @@ Public Class AttendanceFeeScreenTests
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", "1", "UserID", "1")
         Assert.Equal(24D, d.Balance())
         Assert.Equal(-60D, CDec(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""tblARLedger"" WHERE ""InvoiceID"" = @p0 AND ""ReferenceNo"" = @p1", invoice, "CK" & d.FamilyID)))
-        Assert.Contains("<h2>Print Receipts</h2>", Site.GetPage("/FamilyFee/CashReceiptEntry/Print?UserID=1"))
+        Dim print = Site.GetPage("/FamilyFee/CashReceiptEntry/Print?UserID=1")
+        Dim printAction = Regex.Match(print, "<form method=""post"" action=""([^""]*)""").Groups(1).Value
+        Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, printAction, SiteFixture.Form("UserID", "1", "FamilyID", CStr(d.FamilyID), "ReferenceNo", "CK" & d.FamilyID, "ExportFormat", "PDF")))
+        Assert.StartsWith("%PDF", pdf)
+        Assert.Contains("(CK" & d.FamilyID & ") Tj", pdf)
     End Sub
 
     <Fact>

@@ -1161,3 +1161,36 @@ LANGUAGE sql STABLE AS $$
     GROUP BY l."InvoiceID", l."ProgramID", p."ProgramName", l."ProviderID", v."ProviderName"
     ORDER BY p."ProgramName", v."ProviderName"
 $$;
+
+-- Written here because cash receipt entry prints its receipts with it: the family's receipts, entered (tblCashReceiptResult)
+-- or posted (tblARLedger rows with a reference number other than fees and adjustments), one row per invoice applied
+-- to, with the family's and the agency's addresses. Criteria left 0 or NULL match everything.
+CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("TransactionDate" timestamp, "CashReceiptID" integer, "AppliedAmount" numeric, "FamilyAddress" text, "AgencyName" text,
+    "AgencyAddress" text, "AgencyPhone" text, "FamilyID" integer, "ReferenceNo" text, "TransactionAmount" numeric, "UserName" text,
+    "InvoiceInfo" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZip" text)
+LANGUAGE sql STABLE AS $$
+    WITH receipt AS (
+        SELECT r."CashReceiptID" AS id, r."FamilyID", r."InvoiceID", r."TransactionDate", r."ReferenceNo", r."PaymentAmount", r."AppliedAmount", r."UserID"
+        FROM "tblCashReceiptResult" r
+        UNION ALL
+        SELECT l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"
+        FROM "tblARLedger" l WHERE l."ReferenceNo" IS NOT NULL AND NOT l."Void"
+          AND l."TransactionTypeID" NOT IN (SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") IN ('F', 'A'))
+    )
+    SELECT r."TransactionDate", r.id, r."AppliedAmount", concat_ws(' ', f."Address1", f."Address2"), a."AgencyName",
+           concat_ws(' ', a."Address1", a."Address2"), a."Phone", r."FamilyID", r."ReferenceNo", r."PaymentAmount",
+           concat_ws(' ', u."FirstName", u."LastName"), 'Invoice ' || r."InvoiceID", f."PrimaryFirstName", f."PrimaryLastName",
+           f."City", f."State", f."ZipCode", a."City", a."State", a."ZipCode"
+    FROM receipt r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criFamilyID", 0) = 0 OR r."FamilyID" = "criFamilyID") AND (coalesce("criReceiptID", 0) = 0 OR r.id = "criReceiptID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND ("criTransactionStartDate" IS NULL OR r."TransactionDate" >= "criTransactionStartDate")
+      AND ("criTransactionStopDate" IS NULL OR r."TransactionDate" < "criTransactionStopDate" + interval '1 day')
+      AND (nullif("criReferenceNo", '') IS NULL OR r."ReferenceNo" = "criReferenceNo") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+    ORDER BY r."FamilyID", r."ReferenceNo", r."InvoiceID"
+$$;
