@@ -57,6 +57,11 @@ Public Class AttendanceFeeScreenTests
         Site.Post("/AttendanceTracking/AttendanceEntry/CalculateAttendance", March(d))
         grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
         Assert.Contains("""success"":""-1""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
+
+        ' An unexcused absence over the limit (no unexcused days allowed by the system options) is refused.
+        Dim up = AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Unexcused','UP',false,false) RETURNING ""AbsenceTypeID""")
+        Dim check = Site.GetPage($"/AttendanceTracking/AttendanceEntry/ValidateAbsence?ChildID={d.ChildID}&AbsenceTypeID={up}&AbsenceDate=03/05/2025&View=1")
+        Assert.Contains("""unexcusedIsValid"":""False"",""maxUnexcused"":""0"",""currUnexcused"":""1""", check)
     End Sub
 
     <Fact>

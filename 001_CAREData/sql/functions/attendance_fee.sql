@@ -1194,3 +1194,38 @@ LANGUAGE sql STABLE AS $$
       AND (nullif("criReferenceNo", '') IS NULL OR r."ReferenceNo" = "criReferenceNo") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
     ORDER BY r."FamilyID", r."ReferenceNo", r."InvoiceID"
 $$;
+
+-- The family fee statement's texts (tblFamilyFeeStatementSetting), saved and read by fee history's statement form.
+CREATE OR REPLACE FUNCTION "FamilyFeeStatement_SELVITOR"("criRemarksSection" text DEFAULT NULL, "criRemittanceInstructions" text DEFAULT NULL,
+    "criTearOffComments" text DEFAULT NULL, "criRemittanceName" text DEFAULT NULL, "criRemittanceAddress" text DEFAULT NULL,
+    "criRemittanceCity" text DEFAULT NULL, "criRemittanceState" text DEFAULT NULL, "criRemittanceZip" text DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyFeeStatementSetting" VALUES (0, "criRemarksSection", "criRemittanceInstructions", "criTearOffComments",
+        "criRemittanceName", "criRemittanceAddress", "criRemittanceCity", "criRemittanceState", "criRemittanceZip")
+    ON CONFLICT ("Format") DO UPDATE SET "RemarksSection" = EXCLUDED."RemarksSection", "RemittanceInstructions" = EXCLUDED."RemittanceInstructions",
+        "TearOffComments" = EXCLUDED."TearOffComments", "RemittanceName" = EXCLUDED."RemittanceName", "RemittanceAddress" = EXCLUDED."RemittanceAddress",
+        "RemittanceCity" = EXCLUDED."RemittanceCity", "RemittanceState" = EXCLUDED."RemittanceState", "RemittanceZip" = EXCLUDED."RemittanceZip"
+    RETURNING 1
+$$;
+
+CREATE OR REPLACE FUNCTION "GetFamilyFeeStatement_SELVITOR"()
+RETURNS TABLE ("RemarksSection" text, "RemittanceInstructions" text, "TearOffComments" text, "RemittanceName" text,
+    "RemittanceAddress" text, "RemittanceCity" text, "RemittanceState" text, "RemittanceZip" text)
+LANGUAGE sql STABLE AS $$
+    SELECT "RemarksSection", "RemittanceInstructions", "TearOffComments", "RemittanceName", "RemittanceAddress", "RemittanceCity",
+           "RemittanceState", "RemittanceZip" FROM "tblFamilyFeeStatementSetting" WHERE "Format" = 0
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyFeeStatement_QUAVIMEX"("criFormat" integer DEFAULT NULL, "criRemittanceInstructions" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyFeeStatementSetting" ("Format", "RemittanceInstructions") VALUES (coalesce("criFormat", 0), "criRemittanceInstructions")
+    ON CONFLICT ("Format") DO UPDATE SET "RemittanceInstructions" = EXCLUDED."RemittanceInstructions"
+    RETURNING 1
+$$;
+
+CREATE OR REPLACE FUNCTION "GetFamilyFeeStatement_QUAVIMEX"("criFormat" integer DEFAULT NULL)
+RETURNS TABLE ("RemittanceInstructions" text)
+LANGUAGE sql STABLE AS $$
+    SELECT "RemittanceInstructions" FROM "tblFamilyFeeStatementSetting" WHERE "Format" = coalesce("criFormat", 0)
+$$;

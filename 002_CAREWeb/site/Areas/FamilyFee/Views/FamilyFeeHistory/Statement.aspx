@@ -1,0 +1,25 @@
+<%@ Page Title="Family Fee Statement" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Family Fee Statement</h2>
+    <% Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy") %>
+    <%-- The statement's texts are saved for the format (SaveReport_SELVITOR_QUAVIMEX); the statement prints from the report. --%>
+    <form id="texts" method="get" action="<%= Url.Action("SaveReport_SELVITOR_QUAVIMEX") %>">
+        <input type="hidden" name="format" value="<%= ViewData("Format") %>" />
+        <label>Remarks <input name="remarksSection" value="<%= Html.AttributeEncode(ViewData("SELVITORRemarksSection")) %>" /></label>
+        <label>Tear-off comments <input name="tearOffComment" value="<%= Html.AttributeEncode(ViewData("SELVITORTearOffComments")) %>" /></label>
+        <label>Comment <input name="Comment" value="<%= Html.AttributeEncode(ViewData("RemittanceInstruction")) %>" /></label>
+        <label>Remittance instructions <input name="remittanceInstructions" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceInstructions")) %>" /></label>
+        <label>Remit to <input name="remittanceName" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceName")) %>" /></label>
+        <label>Address <input name="remittanceAddress" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceAddress")) %>" /></label>
+        <label>City <input name="remittanceCity" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceCity")) %>" /></label>
+        <label>State <input name="remittanceState" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceState")) %>" /></label>
+        <label>Zip <input name="remittanceZip" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceZip")) %>" /></label>
+        <input type="submit" value="Save texts" />
+    </form>
+    <form method="post" action="<%= Url.Action("DisplayReport", "FamilyFeeStatementReport", New With {.Area = "Reports"}) %>">
+        <label>Division ID <input name="DivisionID" value="<%= ViewData("DivisionID_SubForm") %>" /></label> <label>Family ID <input name="FamilyID" /></label>
+        <label>Start <input name="StartDate" value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate_subForm") %>" /></label>
+        <input type="hidden" name="ExportFormat" value="PDF" />
+        <input type="submit" value="Print statement" />
+    </form>
+</asp:Content>
