@@ -186,7 +186,7 @@ Public Class AttendanceEntryRepository
                       And att.AttendanceDate <= stopDate And att.AttendanceDate >= startDate Select New With {.AttendanceEntry = att, .AttendanceEntryDetails = att.AttendanceEntryDetails}
 
         Dim attList = New List(Of AttendanceEntryDisplay)
-        For Each a In query.ToList()
+        For Each a In query
             Dim attendance = a.AttendanceEntry
             If a.AttendanceEntryDetails.Count > 0 Then
                 Dim details = a.AttendanceEntryDetails.Where(Function(e) e.ClassroomID.HasValue).ToList
@@ -229,7 +229,7 @@ Public Class AttendanceEntryRepository
                           Where att.Child.ID = childID And att.Provider.ID = providerID And att.AttendanceDate <= stopDate And att.AttendanceDate >= startDate Select New With {.AttendanceEntry = att, .AttendanceEntryDetails = att.AttendanceEntryDetails}
 
             Dim attList = New List(Of AttendanceEntryDisplay)
-            For Each a In query.ToList()
+            For Each a In query
                 If ClassroomID > 0 Then
                     If a.AttendanceEntryDetails.Count > 0 Then
                         Dim details = a.AttendanceEntryDetails.Where(Function(e) e.ClassroomID.HasValue).ToList
@@ -295,7 +295,7 @@ Public Class AttendanceEntryRepository
                          Select New With {.ChildFirstName = att.Child.FirstName, .ChildLastName = att.Child.LastName, .AttendanceEntry = att, .AttendanceEntryDetails = att.AttendanceEntryDetails.Where(Function(e) e.ClassroomID = ClassroomID Or ClassroomID = 0)}
 
             Dim attList = New List(Of AttendanceEntryDisplay)
-            For Each check In query.ToList()
+            For Each check In query
 
 
                 Dim att As AttendanceEntry = check.AttendanceEntry

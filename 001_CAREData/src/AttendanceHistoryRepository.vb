@@ -162,7 +162,7 @@ Public Class AttendanceHistoryRepository
 											  Where att.Child.ID = childID And att.Provider.ID = providerID And att.AttendanceDate <= stopDate And att.AttendanceDate >= startDate
 											  Select AttendanceHistoryItem = att, att.AttendanceHistoryDetailItems)
 
-			For Each ahd In attendanceHistoryAndDetail.ToList()
+			For Each ahd In attendanceHistoryAndDetail
 				Dim ahItem = ahd.AttendanceHistoryItem
 				Dim ahdDetail As List(Of AttendanceHistoryDetailItem)
 				If ahd.AttendanceHistoryDetailItems.Count > 0 Then
@@ -211,7 +211,7 @@ Public Class AttendanceHistoryRepository
 											   AttendanceHistoryItem = att, AttendanceHistoryDetailItems = (From e In att.AttendanceHistoryDetailItems
 																											 Where e.ClassroomID = ClassroomID Or ClassroomID = 0))
 
-			For Each ahd In attendanceHistoryAndDetail.ToList()
+			For Each ahd In attendanceHistoryAndDetail
 				Dim childFirstName = ahd.ChildFirstName
 				Dim childlastName = ahd.ChildLastName
 				Dim ahItem As AttendanceHistoryItem = ahd.AttendanceHistoryItem
