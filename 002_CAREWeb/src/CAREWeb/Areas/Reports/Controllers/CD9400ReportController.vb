@@ -103,7 +103,8 @@ Public Class CD9400ReportController
         If form("ProviderID") IsNot Nothing And form("ProviderID") <> "" Then
 
             'Applicable Providers are any with an OrgName. We don't need to worry about Status
-            Dim provider = CAREDataRepository.Entities.Providers.FirstOrDefault(Function(e) e.ID = form("ProviderID"))
+            Dim providerID As Integer = form("ProviderID")
+            Dim provider = CAREDataRepository.Entities.Providers.FirstOrDefault(Function(e) e.ID = providerID)
             'Use provider from Provider table if available. Otherwise use Header value or empty
             Site = If(provider?.Name, "")
 
