@@ -179,10 +179,13 @@ Public Class ReportsATests
     <Fact>
     Public Sub J119_J120_CCB18DetailAndCD9400()
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
+        ' The CCB-18 form itself shows the comments of the division's saved header (its layout binds no other column).
+        Site.Post("/Reports/CCB18Report/SaveHeader/1", "DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T)
+        AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026"), "Comment " & T)
         ' The division's header (agency name) saved on its screen heads the CD-9400.
         Site.Post("/Reports/CD9400Report/SaveHeader/1", "DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T)
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
-                  "Kid" & T, "8", "@", "A", "Agency " & T)
+                  "Kim Kid" & T, "8", "@", "A", "Agency " & T)
     End Sub
 
     ''' <summary>A report procedure called the way ReportController.Preview calls it; its rows.</summary>
