@@ -807,8 +807,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x.exp, x.name
 $$;
 
--- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0) or
--- program (1), of the user (0: all).
+-- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0, 1) or
+-- program (2), of the user (0: all).
 CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0,
     "criSortBy" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
@@ -821,7 +821,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = r."TransactionTypeID" LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = r."PaymentMethodID"
     LEFT JOIN "tblProgram" p ON p."ProgramID" = r."ProgramID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
-    ORDER BY CASE WHEN "criSortBy" = 1 THEN p."ProgramName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", r."TransactionDate"
+    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProgramName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", r."TransactionDate"
 $$;
 
 -- The receipts that cannot post: applied to no invoice of the family, or more than the payment.
