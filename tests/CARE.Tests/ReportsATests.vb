@@ -91,6 +91,9 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J097_J113_J114_SetupListings()
+        For Each listing In {"AgencyReport", "BankAccountReport", "BillingCategoryReport"}
+            Assert.Contains("action=""/Reports/" & listing & "/DisplayReport""", Site.GetPage("/Reports/" & listing))
+        Next
         AssertPdf(Report("/Reports/AgencyReport/DisplayReport"), "Child Care Agency")
         AssertPdf(Report("/Reports/BankAccountReport/DisplayReport"), "Bank " & T, "555" & T)
         AssertPdf(Report("/Reports/BillingCategoryReport/DisplayReport"), "Billing " & T)

@@ -19,6 +19,8 @@ Public Class AgencyReportController
     Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
 
         MyBase.OnActionExecuting(filterContext)
+        ' The setup listing is seen with the rights on its setup screen.
+        SetSecurityInformation("AgencyForm")
 
     End Sub
 

@@ -5,6 +5,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
         Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
             MyBase.OnActionExecuting(filterContext)
+            ' The setup listing is seen with the rights on its setup screen.
+            SetSecurityInformation("SetupBillingCategoryForm")
         End Sub
 
         Function Index() As ActionResult
