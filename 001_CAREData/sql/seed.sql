@@ -430,6 +430,11 @@ WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
 SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'ProgramSource', '0';
 
+-- reports-a: the security object that the agency voucher summary report names.
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
+
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
 

@@ -101,6 +101,7 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J098_AgencyVoucherSummaryExport()
+        Assert.Contains("name=""FiscalStartDate"" value=""07/01/2026", Site.GetPage("/Reports/AgencyVoucherSummaryReport"))
         Assert.Contains("Provider " & T & ",1,1,1234.5600,1234.5600", Report("/Reports/AgencyVoucherSummaryReport/Export", "DivisionID", "0", "ProviderID", Prov.ToString(),
             "ReportDate", "06/30/2026", "FiscalStartDate", "07/01/2025", "FiscalStopDate", "06/30/2026", "isExcelExport", "1"))
     End Sub
