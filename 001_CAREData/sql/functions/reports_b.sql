@@ -240,3 +240,298 @@ LANGUAGE sql STABLE AS $$
       AND ("criEffectiveDate" IS NULL OR ("criEffectiveDate" >= s."StartDate" AND "criEffectiveDate" <= coalesce(s."StopDate", "criEffectiveDate")))
     ORDER BY 19, c."LastName", c."FirstName", s."StartDate"
 $$;
+
+-- J132: the emergency contacts of the child (the first of the list that the form posts), with the family's phones,
+-- the child's physician and the contact named as dentist.
+CREATE OR REPLACE FUNCTION "srptChildEmergencyContact"("criChildID" double precision DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "Address" text, "PrimaryParentLastName" text, "PrimaryParentFirstName" text,
+               "PrimaryCellNumber" text, "PrimaryHomeNumber" text, "PrimaryWorkNumber" text, "SecondaryParentLastName" text,
+               "SecondaryParentFirstName" text, "SecondaryCellNumber" text, "SecondaryHomeNumber" text, "SecondaryWorkNumber" text,
+               "ContactName" text, "CellNumber" text, "HomeNumber" text, "WorkNumber" text, "RelationShip" text,
+               "PhysicianName" text, "PhysicianNumber" text, "PhysicianAddress" text, "DentistName" text, "DentistNumber" text,
+               "DentistAddress" text, "ChildEmergencyContactID" integer, "LastName" text, "MiddleName" text, "FirstName" text,
+               "Gender" text, "City" text, "State" text, "ZipCode" text, "PrimaryParentMiddleName" text, "SecondaryParentMiddleName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."FirstName" || ' ' || c."LastName", c."BirthDate", concat_ws(', ', f."Address1", f."Address2"),
+           f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryCellPhone", f."PrimaryHomePhone", f."PrimaryWorkPhone",
+           f."SecondaryLastName", f."SecondaryFirstName", f."SecondaryCellPhone", f."SecondaryHomePhone", f."SecondaryWorkPhone",
+           e."ContactName", e."CellPhoneNumber", e."HomePhoneNumber", e."PhoneNumber", coalesce(r."Relationship", e."Relationship"),
+           c."PhysicianName", c."PhysicianPhoneNumber", NULL::text, d."ContactName", d."PhoneNumber", d."Address",
+           e."ChildEmergencyContactID", c."LastName", c."MiddleName", c."FirstName", g."Gender", f."City", f."State", f."ZipCode",
+           f."PrimaryMiddleName", NULL::text
+    FROM "tblChild" c
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN "tlnkChildEmergencyContact" e ON e."ChildID" = c."ChildID"
+    LEFT JOIN "tlkpRelationship" r ON r."RelationshipID" = e."RelationshipID"
+    LEFT JOIN LATERAL (SELECT x."ContactName", x."PhoneNumber", x."Address" FROM "tlnkChildEmergencyContact" x
+                       WHERE x."ChildID" = c."ChildID" AND x."Relationship" ILIKE '%dentist%' LIMIT 1) d ON true
+    WHERE c."ChildID" = "criChildID"
+    ORDER BY c."LastName", c."FirstName", e."ChildEmergencyContactID"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptChildEmergencyContactInfo"("criChildID" double precision DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "Address" text, "PrimaryParentLastName" text, "PrimaryParentFirstName" text,
+               "PrimaryCellNumber" text, "PrimaryHomeNumber" text, "PrimaryWorkNumber" text, "SecondaryParentLastName" text,
+               "SecondaryParentFirstName" text, "SecondaryCellNumber" text, "SecondaryHomeNumber" text, "SecondaryWorkNumber" text,
+               "ContactName" text, "CellNumber" text, "HomeNumber" text, "WorkNumber" text, "RelationShip" text,
+               "PhysicianName" text, "PhysicianNumber" text, "PhysicianAddress" text, "DentistName" text, "DentistNumber" text,
+               "DentistAddress" text, "ChildEmergencyContactID" integer, "LastName" text, "MiddleName" text, "FirstName" text,
+               "Gender" text, "City" text, "State" text, "ZipCode" text, "PrimaryParentMiddleName" text, "SecondaryParentMiddleName" text)
+LANGUAGE sql STABLE AS $$ SELECT * FROM "srptChildEmergencyContact"("criChildID") $$;
+
+-- J133: compliance tasks (type 1 family, 2 schedule (the child's), 3 provider; 0 all) of a division. CompletedStatus 1 completed,
+-- 2 not completed, 0 all. SortOption 1 by subject name, 2 by due date.
+CREATE OR REPLACE FUNCTION "srptCompliance"("criDivisionID" double precision DEFAULT 0, "criCompletedStatus" double precision DEFAULT 0,
+    "criCompletionDateFrom" timestamp DEFAULT NULL, "criCompletionDateTo" timestamp DEFAULT NULL, "criDueDateFrom" timestamp DEFAULT NULL,
+    "criDueDateTo" timestamp DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criComplianceType" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criSortOption" double precision DEFAULT 1,
+    "criComplianceTaskID" double precision DEFAULT 0)
+RETURNS TABLE ("ComplianceTask" text, "CompletionDate" timestamp, "Memo" text, "SpecialistID" integer, "SpecialistName" text,
+               "ComplianceSubjectID" integer, "ComplianceSubjectName" text, "MailingAddress" text, "ComplianceTypeID" integer, "Phone" text,
+               "ComplianceType" integer, "ComplianceID" integer, "DueDate" timestamp, "SortByLastName" text, "SortByFirstName" text,
+               "MailingCity" text, "MailingState" text, "MailingZipCode" text)
+LANGUAGE sql STABLE AS $$
+    WITH t AS (
+        SELECT 1 ty, 'Family' tyn, fc."FamilyComplianceID" id, fc."SpecialistID" sid, fc."DueDate" due, ft."ComplianceTaskID" task, ft."Memo" memo,
+               ft."CompletionDate" done, f."FamilyID" subj, f."PrimaryFirstName" || ' ' || f."PrimaryLastName" nm, f."PrimaryLastName" ln, f."PrimaryFirstName" fn,
+               coalesce(f."MailAddress1", f."Address1") ad, coalesce(f."MailCity", f."City") ci, coalesce(f."MailState", f."State") st,
+               coalesce(f."MailZipCode", f."ZipCode") zc, f."PrimaryHomePhone" ph, f."DivisionID" div, NULL::timestamp svc0, NULL::timestamp svc1
+        FROM "tblFamilyCompliance" fc JOIN "tblFamilyComplianceTask" ft ON ft."FamilyComplianceID" = fc."FamilyComplianceID"
+        JOIN "tblFamily" f ON f."FamilyID" = fc."FamilyID"
+        UNION ALL
+        SELECT 3, 'Provider', pc."ProviderComplianceID", pc."SpecialistID", pc."DueDate", pt."ComplianceTaskID", pt."Memo", pt."CompletionDate",
+               p."ProviderID", p."ProviderName", p."ProviderName", p."ProviderName", coalesce(p."MailAddress1", p."Address1"), coalesce(p."MailCity", p."City"),
+               coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode"), p."Phone", NULL, p."ServiceStartDate", p."ServiceStopDate"
+        FROM "tblProviderCompliance" pc JOIN "tblProviderComplianceTask" pt ON pt."ProviderComplianceID" = pc."ProviderComplianceID"
+        JOIN "tblProvider" p ON p."ProviderID" = pc."ProviderID"
+        UNION ALL
+        SELECT 2, 'Schedule', sc."ScheduleComplianceID", sc."SpecialistID", sc."DueDate", st."ComplianceTaskID", st."Memo", st."CompletionDate",
+               s."ScheduleID", c."FirstName" || ' ' || c."LastName", c."LastName", c."FirstName", f."Address1", f."City", f."State", f."ZipCode",
+               f."PrimaryHomePhone", f."DivisionID", s."StartDate", s."StopDate"
+        FROM "tblScheduleCompliance" sc JOIN "tblScheduleComplianceTask" st ON st."ScheduleComplianceID" = sc."ScheduleComplianceID"
+        JOIN "tblSchedule" s ON s."ScheduleID" = sc."ScheduleID" JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID")
+    SELECT k."ComplianceTask", t.done, t.memo, t.sid, sp."FirstName" || ' ' || sp."LastName", t.subj, t.nm, t.ad, t.ty, t.ph, t.ty, t.id, t.due,
+           t.ln, t.fn, t.ci, t.st, t.zc
+    FROM t JOIN "tlkpComplianceTask" k ON k."ComplianceTaskID" = t.task
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = t.sid
+    WHERE (coalesce("criComplianceType", 0) = 0 OR t.ty = "criComplianceType")
+      AND (coalesce("criDivisionID", 0) = 0 OR t.div IS NULL OR t.div = "criDivisionID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR t.sid = "criSpecialistID")
+      AND (coalesce("criComplianceTaskID", 0) = 0 OR t.task = "criComplianceTaskID")
+      AND (coalesce("criCompletedStatus", 0) = 0 OR ("criCompletedStatus" = 1) = (t.done IS NOT NULL))
+      AND ("criCompletionDateFrom" IS NULL OR t.done >= "criCompletionDateFrom") AND ("criCompletionDateTo" IS NULL OR t.done <= "criCompletionDateTo")
+      AND ("criDueDateFrom" IS NULL OR t.due >= "criDueDateFrom") AND ("criDueDateTo" IS NULL OR t.due <= "criDueDateTo")
+      AND ("criServiceDateFrom" IS NULL OR t.svc0 >= "criServiceDateFrom") AND ("criServiceDateTo" IS NULL OR t.svc0 <= "criServiceDateTo")
+    ORDER BY t.tyn, CASE WHEN "criSortOption" = 2 THEN to_char(t.due, 'YYYYMMDD') ELSE t.ln || ' ' || t.fn END, k."ComplianceTask"
+$$;
+
+-- J135: the children scheduled in the dates (at agency-owned centers with AgencyOwnedCenter 1) for the consent form.
+CREATE OR REPLACE FUNCTION "srptEmergencyMedicalTreatment"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 0,
+    "criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("HomeAddress" text, "ProviderName" text, "ChildName" text, "PrimaryHomePhone" text, "WorkPhone" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT concat_ws(', ', f."Address1", f."Address2", f."City", f."State" || ' ' || f."ZipCode"), p."ProviderName",
+           c."FirstName" || ' ' || c."LastName", f."PrimaryHomePhone", f."PrimaryWorkPhone"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criAgencyOwnedCenter", 0) <> 1 OR p."AgencyOwnedCenter")
+      AND ("criScheduleDateTo" IS NULL OR s."StartDate" <= "criScheduleDateTo")
+      AND ("criScheduleDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleDateFrom") >= "criScheduleDateFrom")
+    ORDER BY 2, 3
+$$;
+
+-- Family fee ledger rows (tblARLedger, or the archive tarcARLedger with DataSource true).
+CREATE OR REPLACE FUNCTION "rptbARLedger"(arc boolean DEFAULT false)
+RETURNS TABLE ("LedgerID" integer, "BatchID" integer, "InvoiceID" integer, "InvoiceDate" timestamp, "FamilyID" integer, "ChildID" integer,
+               "ProgramID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "Total" numeric, "Amount" numeric,
+               "TransactionTypeID" integer, "Description" text, "UserID" integer, "Void" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT "LedgerID", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+           "Total", "Amount", "TransactionTypeID", "Description", "UserID", "Void" FROM "tblARLedger" WHERE NOT coalesce(arc, false)
+    UNION ALL
+    SELECT "LedgerID", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate",
+           "Total", "Amount", "TransactionTypeID", "Description", "UserID", "Void" FROM "tarcARLedger" WHERE coalesce(arc, false)
+$$;
+
+-- J150: family fee ledger history in the criteria (ReportFormat 1 without the family groups, as the report shows it).
+-- ExcludeCreditBalances leaves out families whose balance is below zero.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeHistory"("criBatchIDStart" double precision DEFAULT NULL, "criBatchIDStop" double precision DEFAULT NULL,
+    "criServiceStart" timestamp DEFAULT NULL, "criServiceStop" timestamp DEFAULT NULL, "criInvoiceIDStart" double precision DEFAULT NULL,
+    "criInvoiceIDStop" double precision DEFAULT NULL, "criInvoiceStartDate" timestamp DEFAULT NULL, "criInvoiceStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT NULL, "criTransactionTypeID" double precision DEFAULT NULL,
+    "criVoid" boolean DEFAULT false, "criDataSource" boolean DEFAULT false, "criProviderID" double precision DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT 1, "criExcludeCreditBalances" boolean DEFAULT false)
+RETURNS TABLE ("BatchID" integer, "InvoiceID" integer, "StopDate" timestamp, "TransactionType" text, "Description" text, "Amount" numeric,
+               "InvoiceDate" timestamp, "StartDate" timestamp, "Void" boolean, "GroupID" integer, "GroupType" text, "FamilyID" integer,
+               "GroupName" text, "FamilyName" text, "ChildID" integer, "ChildName" text, "ProgramID" integer, "ProgramName" text,
+               "UserID" integer, "UserName" text, "ProviderID" integer, "ProviderName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."BatchID", l."InvoiceID", l."StopDate", t."TransactionType", l."Description", coalesce(l."Total", l."Amount"), l."InvoiceDate",
+           l."StartDate", l."Void", f."FamilyID", 'Family', f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName",
+           f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProgramID", p."ProgramName",
+           u."UserID", u."FirstName" || ' ' || u."LastName", pr."ProviderID", pr."ProviderName"
+    FROM "rptbARLedger"("criDataSource") l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = l."ProviderID"
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyID", 0) = 0 OR l."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+      AND ("criProgramID" IS NULL OR l."ProgramID" = "criProgramID")
+      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+      AND ("criTransactionTypeID" IS NULL OR l."TransactionTypeID" = "criTransactionTypeID")
+      AND (coalesce("criVoid", false) OR NOT coalesce(l."Void", false))
+      AND ("criBatchIDStart" IS NULL OR l."BatchID" >= "criBatchIDStart") AND ("criBatchIDStop" IS NULL OR l."BatchID" <= "criBatchIDStop")
+      AND ("criInvoiceIDStart" IS NULL OR l."InvoiceID" >= "criInvoiceIDStart") AND ("criInvoiceIDStop" IS NULL OR l."InvoiceID" <= "criInvoiceIDStop")
+      AND ("criServiceStart" IS NULL OR l."StartDate" >= "criServiceStart") AND ("criServiceStop" IS NULL OR l."StartDate" <= "criServiceStop")
+      AND ("criInvoiceStartDate" IS NULL OR l."InvoiceDate" >= "criInvoiceStartDate") AND ("criInvoiceStopDate" IS NULL OR l."InvoiceDate" <= "criInvoiceStopDate")
+      AND (NOT coalesce("criExcludeCreditBalances", false)
+           OR (SELECT sum(coalesce(x."Total", x."Amount")) FROM "tblARLedger" x WHERE x."FamilyID" = f."FamilyID" AND NOT coalesce(x."Void", false)) >= 0)
+    ORDER BY f."PrimaryLastName", f."FamilyID", l."InvoiceDate", l."LedgerID"
+$$;
+
+-- J147: each family's fee activity in the dates: an opening balance line, then each charge (fee), payment and
+-- adjustment; Balance is the line's amount, which the report adds up to the amount due.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeActivityStatement"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
+    "criSpecialistID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT NULL,
+    "criLimitToProgram" boolean DEFAULT false)
+RETURNS TABLE ("InvoiceID" integer, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric, "Balance" numeric,
+               "Adjustments" numeric, "InvoiceDate" timestamp, "Payments" numeric, "Fees" numeric, "FamilyID" integer, "FamilyAddress" text,
+               "SpecialistName" text, "ProviderName" text, "ProviderAddress" text, "ProviderPhone" text, "TaxID" text, "FamilyName" text,
+               "SortPrimaryByLastName" text, "SortPrimaryByFirstName" text, "TransactionTypeCode" text, "TransactionTypeID" integer,
+               "StatementStart" timestamp, "StatementStop" timestamp, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, coalesce(l."Total", l."Amount", 0) amt, t."TransactionTypeCode" code FROM "tblARLedger" l
+        LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+        WHERE NOT coalesce(l."Void", false)
+          AND (NOT coalesce("criLimitToProgram", false) OR "criProgramID" IS NULL OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")),
+    fam AS (
+        SELECT f.*, sp."FirstName" || ' ' || sp."LastName" spn, sp."SpecialistID" sid FROM "tblFamily" f
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND EXISTS (SELECT 1 FROM l WHERE l."FamilyID" = f."FamilyID" AND l."InvoiceDate" <= "criStopDate"
+                      AND ("criProgramID" IS NULL OR l."ProgramID" = "criProgramID")
+                      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID")))),
+    lines AS (
+        SELECT f."FamilyID", NULL::integer inv, "criStartDate" d, 'Balance forward' descr, NULL::text code, NULL::integer ttid, NULL::integer prov,
+               (SELECT coalesce(sum(l.amt), 0) FROM l WHERE l."FamilyID" = f."FamilyID" AND l."InvoiceDate" < "criStartDate") amt, 0 ord
+        FROM fam f
+        UNION ALL
+        SELECT l."FamilyID", l."InvoiceID", l."InvoiceDate", l."Description", l.code, l."TransactionTypeID", l."ProviderID", l.amt, l."LedgerID"
+        FROM l JOIN fam f ON f."FamilyID" = l."FamilyID"
+        WHERE l."InvoiceDate" >= "criStartDate" AND l."InvoiceDate" < "criStopDate" + interval '1 day')
+    SELECT x.inv, to_char(x.d, 'MM/DD/YYYY'), x.descr,
+           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> 'A' THEN x.amt ELSE 0 END,
+           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> 'A' THEN -x.amt ELSE 0 END,
+           x.amt,
+           CASE WHEN x.code = 'A' THEN x.amt ELSE 0 END, x.d,
+           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> 'A' THEN -x.amt ELSE 0 END,
+           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> 'A' THEN x.amt ELSE 0 END,
+           f."FamilyID", concat_ws(', ', f."Address1", f."Address2"), f.spn, p."ProviderName", concat_ws(', ', p."Address1", p."Address2"), p."Phone",
+           p."TaxID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryLastName", f."PrimaryFirstName", x.code, x.ttid,
+           "criStartDate", "criStopDate", f."City", f."State", f."ZipCode", p."City", p."State", p."ZipCode"
+    FROM lines x JOIN fam f ON f."FamilyID" = x."FamilyID"
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = x.prov
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", x.d, x.ord
+$$;
+
+-- J148: the family fee adjustments calculated for the user (tblFamilyFeeAdjustmentResult): the billed charge and the
+-- recalculated one, and the exceptions: months of the dates with no family fee billed for a scheduled child.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeAdjustmentSummary"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "criUserID" double precision DEFAULT 0,
+    "criInvoiceDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("StartDate" timestamp, "ChildName" text, "ChildID" integer, "CareTime" text, "ProgramID" integer, "Total" numeric,
+               "RealCareTime" text, "RealProgramID" integer, "RealTotal" numeric, "AdjustmentTotal" numeric, "FamilyID" integer, "FamilyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."StartDate", c."LastName" || ', ' || c."FirstName", c."ChildID", ct."CareTime", r."ProgramID", r."Total", rct."CareTime",
+           r."RealProgramID", r."RealTotal", r."AdjustmentTotal", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName"
+    FROM "tblFamilyFeeAdjustmentResult" r
+    JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = r."ChildID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = r."CareTimeID"
+    LEFT JOIN "tlkpCareTime" rct ON rct."CareTimeID" = r."RealCareTimeID"
+    WHERE (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyID", 0) = 0 OR r."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+      AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+      AND ("criStartDate" IS NULL OR r."StartDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."StartDate" <= "criStopDate")
+    ORDER BY f."PrimaryLastName", f."FamilyID", c."LastName", r."StartDate"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptFamilyFeeAdjustmentException"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "MonthDate" timestamp, "Billed" boolean, "FamilyID" integer, "FamilyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."LastName" || ', ' || c."FirstName", m::timestamp, false, f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    CROSS JOIN generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m
+    WHERE s."IncludeInFamilyFee" AND NOT coalesce(f."WaiveFee", false)
+      AND s."StartDate" < m + interval '1 month' AND coalesce(s."StopDate", m) >= m
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID")
+      AND NOT EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = c."ChildID" AND NOT coalesce(l."Void", false) AND coalesce(l."Total", 0) > 0
+                      AND l."StartDate" < m + interval '1 month' AND coalesce(l."StopDate", l."StartDate") >= m)
+    GROUP BY c."ChildID", m, f."FamilyID"
+    ORDER BY 6, 2, 3
+$$;
+
+-- J149: family fee charges of a child that overlap another charge of the same child: among the billed ledger
+-- (DuplicateLocation "Billed", PreviouslyBilled 1) or the calculated fees not yet billed ("Entry", PreviouslyBilled 0); 2 both.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeEntry_DuplicateSubmission"("criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criPreviouslyBilled" double precision DEFAULT 2)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "FamilyID" integer, "ChildID" integer, "DuplicateLocation" text,
+               "PrimaryFirstName" text, "PrimaryLastName" text, "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    WITH e AS (
+        SELECT 'Billed' loc, l."LedgerID" id, l."ChildID", l."ProgramID", l."ProviderID", l."StartDate", l."StopDate" FROM "tblARLedger" l
+        WHERE NOT coalesce(l."Void", false) AND coalesce(l."Total", 0) > 0 AND l."ChildID" IS NOT NULL
+        UNION ALL
+        SELECT 'Entry', -r."ResultID", r."ChildID", r."ProgramID", r."ProviderID", r."StartDate", r."StopDate" FROM "tblFamilyFeeResult" r)
+    SELECT DISTINCT a."StartDate", a."StopDate", f."FamilyID", c."ChildID", a.loc, f."PrimaryFirstName", f."PrimaryLastName", c."FirstName", c."LastName"
+    FROM e a JOIN e b ON b."ChildID" = a."ChildID" AND b.id <> a.id AND b."StartDate" <= coalesce(a."StopDate", a."StartDate")
+                     AND coalesce(b."StopDate", b."StartDate") >= a."StartDate" AND coalesce(b."ProgramID", 0) = coalesce(a."ProgramID", 0)
+    JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    WHERE (coalesce("criPreviouslyBilled", 2) = 2 OR ("criPreviouslyBilled" = 1) = (a.loc = 'Billed'))
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+      AND ("criStartDate" IS NULL OR a."StartDate" >= "criStartDate") AND ("criStopDate" IS NULL OR a."StartDate" <= "criStopDate")
+    ORDER BY 7, 6, 9, 8, 1
+$$;

@@ -1,0 +1,45 @@
+-- Rows for the report tests of ReportsBTests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
+-- certificate status on the schedule, a family note, an enhanced referral, an evening schedule line, an emergency
+-- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check.
+DO $$
+DECLARE
+    fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
+    kid int := (SELECT "ChildID" FROM "tblChild" WHERE "LastName" = 'Kid__T__');
+    sch int := (SELECT "ScheduleID" FROM "tblSchedule" WHERE "ChildID" = kid);
+    spec int := (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__');
+    prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
+    prog int := (SELECT "ProgramID" FROM "tblProgram" WHERE "ProgramName" = 'Program __T__');
+    cst int := (SELECT coalesce(max("CertificateStatusID"), 0) + 1 FROM "tlkpCertificateStatus");
+    task int := (SELECT coalesce(max("ComplianceTaskID"), 0) + 1 FROM "tlkpComplianceTask");
+    fc int := (SELECT coalesce(max("FamilyComplianceID"), 0) + 1 FROM "tblFamilyCompliance");
+    ct int := (SELECT coalesce(max("CareTimeID"), 0) + 1 FROM "tlkpCareTime");
+    nt int := (SELECT coalesce(max("FamilyNoteTypeID"), 0) + 1 FROM "tlkpFamilyNoteType");
+BEGIN
+    INSERT INTO "tlkpCertificateStatus" ("CertificateStatusID", "CertificateStatus", "CertificateStatusCode") VALUES (cst, 'Mailed __T__', 'M');
+    UPDATE "tblSchedule" SET "CertificateStatusID" = cst WHERE "ScheduleID" = sch;
+    UPDATE "tblScheduleDetail" SET "Evening" = true, "PartTimeRate" = 31.5 WHERE "ScheduleID" = sch;
+    UPDATE "tblChild" SET "PhysicianName" = 'Dr __T__', "PhysicianPhoneNumber" = '555-0100' WHERE "ChildID" = kid;
+    UPDATE "tblFamily" SET "PrimaryHomePhone" = '555-0111', "PrimaryWorkPhone" = '555-0122', "CaseNumber" = 'C__T__' WHERE "FamilyID" = fam;
+    INSERT INTO "tlkpFamilyNoteType" ("FamilyNoteTypeID", "FamilyNoteType", "FamilyNoteTypeCode", "Message") VALUES (nt, 'Call __T__', 'C', false);
+    INSERT INTO "tlnkFamilyNotes" ("FamilyNotesID", "FamilyID", "NotesDate", "Notes", "EntryUserID", "EntryDate", "FamilyNoteTypeID", "Viewed")
+    VALUES ((SELECT coalesce(max("FamilyNotesID"), 0) + 1 FROM "tlnkFamilyNotes"), fam, '2026-02-05', 'Called about __T__', 1, now(), nt, false);
+    INSERT INTO "tlnkFamilyST101" ("FamilyST101ID", "FamilyID", "ST101Date", "EnhancedReferralDate")
+    VALUES ((SELECT coalesce(max("FamilyST101ID"), 0) + 1 FROM "tlnkFamilyST101"), fam, '2026-02-01', '2026-02-10');
+    INSERT INTO "tlnkChildEmergencyContact" ("ChildEmergencyContactID", "ChildID", "CommTypeID", "ContactName", "PhoneNumber", "HomePhoneNumber",
+        "CellPhoneNumber", "Relationship", "AddSMS", "CellPhoneAddSMS", "HomePhoneAddSMS")
+    VALUES ((SELECT coalesce(max("ChildEmergencyContactID"), 0) + 1 FROM "tlnkChildEmergencyContact"), kid, 1, 'Grandma __T__', '555-0133',
+        '555-0144', '555-0155', 'Grandmother', false, false, false);
+    INSERT INTO "tlkpComplianceTask" ("ComplianceTaskID", "ComplianceTask", "Family", "Provider", "Schedule", "ComplianceTaskCode")
+    VALUES (task, 'Recertify __T__', true, false, false, 'R');
+    INSERT INTO "tblFamilyCompliance" ("FamilyComplianceID", "FamilyID", "SpecialistID", "DueDate") VALUES (fc, fam, spec, '2026-03-15');
+    INSERT INTO "tblFamilyComplianceTask" ("FamilyComplianceTaskID", "FamilyComplianceID", "ComplianceTaskID", "Memo")
+    VALUES ((SELECT coalesce(max("FamilyComplianceTaskID"), 0) + 1 FROM "tblFamilyComplianceTask"), fc, task, 'Memo __T__');
+    INSERT INTO "tlkpCareTime" ("CareTimeID", "CareTime", "CareTimeCode") VALUES (ct, 'Full __T__', 'F'), (ct + 1, 'Part __T__', 'P');
+    INSERT INTO "tblFamilyFeeAdjustmentResult" ("ResultID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate", "StopDate",
+        "CareTimeID", "Total", "RealProgramID", "RealCareTimeID", "RealTotal", "AdjustmentTotal", "UserID")
+    VALUES ((SELECT coalesce(max("ResultID"), 0) + 1 FROM "tblFamilyFeeAdjustmentResult"), fam, kid, prog, sch, prov, '2026-01-01', '2026-01-31',
+        ct, 150, prog, ct + 1, 95.25, -54.75, 1);
+    INSERT INTO "tblFamilyFeeResult" ("ResultID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID",
+        "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID")
+    VALUES ((SELECT coalesce(max("ResultID"), 0) + 1 FROM "tblFamilyFeeResult"), fam, kid, prog, sch, prov, '2026-01-15', '2026-01-31', 0, 0, ct, 75, 1, 75, 1);
+END $$;
