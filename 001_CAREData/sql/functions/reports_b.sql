@@ -535,3 +535,138 @@ LANGUAGE sql STABLE AS $$
       AND ("criStartDate" IS NULL OR a."StartDate" >= "criStartDate") AND ("criStopDate" IS NULL OR a."StartDate" <= "criStopDate")
     ORDER BY 7, 6, 9, 8, 1
 $$;
+
+-- J141: enrollment activity of the dates from the schedules: children enrolled on the first day (beginning),
+-- starting in the dates (entries), stopping in the dates (lefts), and served (beginning + entries); by provider,
+-- or with criSubReport 1 (the report's program sub-report) by program.
+CREATE OR REPLACE FUNCTION "srptEnrollmentActivity"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criSubReport" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyID" integer, "AgencyName" text, "ProviderID" integer, "ProviderName" text, "ProgramName" text,
+               "BeginningEnrollment" bigint, "Entries" bigint, "Lefts" bigint, "TotalServed" bigint, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH s AS (
+        SELECT s."ChildID", s."ProviderID", p."ProgramName",
+               (s."StartDate" < "criStartDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate") b,
+               (s."StartDate" >= "criStartDate" AND s."StartDate" <= "criStopDate") e,
+               (s."StopDate" >= "criStartDate" AND s."StopDate" < "criStopDate") l
+        FROM "tblSchedule" s
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") p ON true
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID")
+          AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate")
+    SELECT a."AgencyID", a."AgencyName", CASE WHEN coalesce("criSubReport", 0) = 1 THEN NULL ELSE pr."ProviderID" END,
+           CASE WHEN coalesce("criSubReport", 0) = 1 THEN NULL ELSE pr."ProviderName" END,
+           CASE WHEN coalesce("criSubReport", 0) = 1 THEN s."ProgramName" END,
+           count(DISTINCT s."ChildID") FILTER (WHERE s.b), count(DISTINCT s."ChildID") FILTER (WHERE s.e),
+           count(DISTINCT s."ChildID") FILTER (WHERE s.l), count(DISTINCT s."ChildID") FILTER (WHERE s.b OR s.e), "criStartDate", "criStopDate"
+    FROM s JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    CROSS JOIN (SELECT "AgencyID", "AgencyName" FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    GROUP BY a."AgencyID", a."AgencyName", 3, 4, 5
+    ORDER BY 4, 5
+$$;
+
+-- The number of distinct values in a window from their dense_rank up and down: up + down - 1.
+CREATE OR REPLACE FUNCTION "rptbDistinctCount"(up bigint, down bigint) RETURNS bigint
+LANGUAGE sql IMMUTABLE AS $$ SELECT up + down - 1 $$;
+
+-- J146: the children of the families in the criteria with their schedules' providers in the dates; the counts of
+-- children, families and providers in all, by group (1 city, 2 zip code, 3 child age) and families by provider.
+-- SingleParent and ActiveFamily: 1 yes, 0 no, 2 either.
+CREATE OR REPLACE FUNCTION "srptFamilyCount"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criProgramGroupID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL, "criCityFrom" text DEFAULT NULL, "criCityTo" text DEFAULT NULL, "criChildAgeFrom" numeric DEFAULT NULL,
+    "criChildAgeTo" numeric DEFAULT NULL, "criSingleParent" double precision DEFAULT 2, "criActiveFamily" double precision DEFAULT 2,
+    "criNeedStatusID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criGroupBy" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 1, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("LastName" text, "FirstName" text, "ChildID" integer, "ChildAge" integer, "ProgramName" text, "ChildStatus" text,
+               "FamilyID" integer, "PrimaryLastName" text, "PrimaryFirstName" text, "Address1" text, "Address2" text, "PrimaryPhone" text,
+               "ProviderID" integer, "ProviderName" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderPhone" text,
+               "GroupBy" text, "GroupByChildAge" integer, "ChildCountTotal" bigint, "FamilyCountTotal" bigint, "ProviderCountTotal" bigint,
+               "FamilyCountByProvider" bigint, "FamilyCountByGroup" bigint, "ChildCountByGroup" bigint, "ProviderCountByGroup" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT c."LastName", c."FirstName", c."ChildID", date_part('year', age(coalesce("criStopDate", now()), c."BirthDate"))::int age,
+               p."ProgramName", (SELECT st."ChildStatus" FROM "tlnkChildStatus" cs JOIN "tlkpChildStatus" st ON st."ChildStatusID" = cs."StatusID"
+                                 WHERE cs."ChildID" = c."ChildID" ORDER BY cs."StatusStartDate" DESC LIMIT 1) cst,
+               f."FamilyID", f."PrimaryLastName", f."PrimaryFirstName", f."Address1", f."Address2", f."PrimaryHomePhone",
+               CASE WHEN "criReportFormat" = 2 THEN pr."ProviderID" END prov, pr."ProviderName", pr."Address1" pa1, pr."Address2" pa2, pr."Phone",
+               CASE coalesce("criGroupBy", 1) WHEN 2 THEN f."ZipCode" WHEN 3 THEN date_part('year', age(coalesce("criStopDate", now()), c."BirthDate"))::text ELSE f."City" END grp
+        FROM "tblSchedule" s
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") p ON true
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID")
+          AND ("criZipCodeFrom" IS NULL OR f."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR f."ZipCode" <= "criZipCodeTo")
+          AND ("criCityFrom" IS NULL OR upper(f."City") >= upper("criCityFrom")) AND ("criCityTo" IS NULL OR upper(f."City") <= upper("criCityTo"))
+          AND ("criChildAgeFrom" IS NULL OR date_part('year', age(coalesce("criStopDate", now()), c."BirthDate")) >= "criChildAgeFrom")
+          AND ("criChildAgeTo" IS NULL OR date_part('year', age(coalesce("criStopDate", now()), c."BirthDate")) <= "criChildAgeTo")
+          AND (coalesce("criSingleParent", 2) = 2 OR ("criSingleParent" = 1) = coalesce(f."SingleParent", false))
+          AND (coalesce("criActiveFamily", 2) = 2 OR ("criActiveFamily" = 1) = (f."TermDate" IS NULL OR f."TermDate" > now()))
+          AND (coalesce("criNeedStatusID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilyNeedStatus" n WHERE n."FamilyID" = f."FamilyID" AND n."NeedStatusID" = "criNeedStatusID"))
+          AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate"))
+    SELECT DISTINCT r."LastName", r."FirstName", r."ChildID", r.age, r."ProgramName", r.cst, r."FamilyID", r."PrimaryLastName", r."PrimaryFirstName",
+           r."Address1", r."Address2", r."PrimaryHomePhone", r.prov, CASE WHEN r.prov IS NOT NULL THEN r."ProviderName" END, r.pa1, r.pa2, r."Phone",
+           r.grp, CASE WHEN "criGroupBy" = 3 THEN r.age END,
+           "rptbDistinctCount"(dense_rank() OVER (ORDER BY r."ChildID"), dense_rank() OVER (ORDER BY r."ChildID" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (ORDER BY r."FamilyID"), dense_rank() OVER (ORDER BY r."FamilyID" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (ORDER BY r."ProviderName"), dense_rank() OVER (ORDER BY r."ProviderName" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.prov ORDER BY r."FamilyID"), dense_rank() OVER (PARTITION BY r.prov ORDER BY r."FamilyID" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.grp ORDER BY r."FamilyID"), dense_rank() OVER (PARTITION BY r.grp ORDER BY r."FamilyID" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ChildID"), dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ChildID" DESC)),
+           "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ProviderName"), dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ProviderName" DESC))
+    FROM r
+    ORDER BY r.grp, 14, r."PrimaryLastName", r."FamilyID", r."LastName", r."FirstName"
+$$;
+
+-- J144: families referred (ST-101 date) in the dates: the days from referral to contact (the enhanced referral) and
+-- from contact to intake (the authorization), what is pending, and the group's totals (GroupBy 1 specialist, 2 division,
+-- 0 none). ReportFormat 1 (summary) gives one row a group, 2 one row a family.
+CREATE OR REPLACE FUNCTION "srptFamilyContactStatus"("criFamilyID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criReferralDateFrom" timestamp DEFAULT NULL, "criReferralDateTo" timestamp DEFAULT NULL,
+    "criGroupBy" double precision DEFAULT 0, "criReportFormat" double precision DEFAULT 2)
+RETURNS TABLE ("ReferralDateFrom" timestamp, "ReferralDateTo" timestamp, "TotalReferrals" bigint, "TotalContactedWithin24Hours" bigint,
+               "TotalContactedAfter24Hours" bigint, "TotalIntakesWithin5Days" bigint, "TotalIntakesAfter5Days" bigint, "TotalContactPending" bigint,
+               "TotalIntakesPending" bigint, "TotalCompletedStage1" bigint, "TotalCompletedStage2" bigint, "TotalDenials" bigint,
+               "GroupByName" text, "SortBy" text, "ContactDate" timestamp, "ReferralDate" timestamp, "PrimaryParentName" text,
+               "NoDaysContactAfterReferral" integer, "IntakeDate" timestamp, "NoDaysIntakeAfterContact" integer, "ContactPending" boolean,
+               "IntakePending" boolean, "GroupBy" text, "FamilyID" integer, "FamilyName" text)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName" pn, f."PrimaryLastName" || ', ' || f."PrimaryFirstName" fname,
+               x."ST101Date" rd, x."EnhancedReferralDate" cd, x."AuthorizationDate" id, x."DenialDate" dd, f."Stage1Stop", f."Stage2Stop",
+               CASE "criGroupBy" WHEN 1 THEN sp."FirstName" || ' ' || sp."LastName" WHEN 2 THEN d."Division" ELSE '' END grp
+        FROM "tlnkFamilyST101" x
+        JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND ("criReferralDateFrom" IS NULL OR x."ST101Date" >= "criReferralDateFrom")
+          AND ("criReferralDateTo" IS NULL OR x."ST101Date" < "criReferralDateTo" + interval '1 day')),
+    t AS (
+        SELECT r.*, count(*) OVER g tr, count(*) FILTER (WHERE r.cd <= r.rd + interval '1 day') OVER g c24,
+               count(*) FILTER (WHERE r.cd > r.rd + interval '1 day') OVER g c24a, count(*) FILTER (WHERE r.id <= r.cd + interval '5 days') OVER g i5,
+               count(*) FILTER (WHERE r.id > r.cd + interval '5 days') OVER g i5a, count(*) FILTER (WHERE r.cd IS NULL) OVER g cp,
+               count(*) FILTER (WHERE r.id IS NULL) OVER g ip, count(*) FILTER (WHERE r."Stage1Stop" IS NOT NULL) OVER g s1,
+               count(*) FILTER (WHERE r."Stage2Stop" IS NOT NULL) OVER g s2, count(*) FILTER (WHERE r.dd IS NOT NULL) OVER g den,
+               row_number() OVER (PARTITION BY r.grp ORDER BY r.fname) n
+        FROM r WINDOW g AS (PARTITION BY r.grp))
+    SELECT "criReferralDateFrom", "criReferralDateTo", t.tr, t.c24, t.c24a, t.i5, t.i5a, t.cp, t.ip, t.s1, t.s2, t.den, t.grp, t.grp,
+           t.cd, t.rd, t.pn, (t.cd::date - t.rd::date), t.id, (t.id::date - t.cd::date), t.cd IS NULL, t.id IS NULL, t.grp, t."FamilyID", t.fname
+    FROM t WHERE coalesce("criReportFormat", 2) <> 1 OR t.n = 1
+    ORDER BY t.grp, t.fname
+$$;
