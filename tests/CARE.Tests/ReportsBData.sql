@@ -13,6 +13,7 @@ DECLARE
     task int := (SELECT coalesce(max("ComplianceTaskID"), 0) + 1 FROM "tlkpComplianceTask");
     fc int := (SELECT coalesce(max("FamilyComplianceID"), 0) + 1 FROM "tblFamilyCompliance");
     ct int := (SELECT coalesce(max("CareTimeID"), 0) + 1 FROM "tlkpCareTime");
+    chk int := (SELECT coalesce(max("CheckID"), 0) + 1 FROM "tblCheck");
     nt int := (SELECT coalesce(max("FamilyNoteTypeID"), 0) + 1 FROM "tlkpFamilyNoteType");
 BEGIN
     INSERT INTO "tlkpCertificateStatus" ("CertificateStatusID", "CertificateStatus", "CertificateStatusCode") VALUES (cst, 'Mailed __T__', 'M');
@@ -42,4 +43,7 @@ BEGIN
     INSERT INTO "tblFamilyFeeResult" ("ResultID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID",
         "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID")
     VALUES ((SELECT coalesce(max("ResultID"), 0) + 1 FROM "tblFamilyFeeResult"), fam, kid, prog, sch, prov, '2026-01-15', '2026-01-31', 0, 0, ct, 75, 1, 75, 1);
+    INSERT INTO "tblCheck" ("CheckID", "CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
+    VALUES (chk, 70000 + chk, 0, '2026-03-06', '2026-03-06', false, false, true);
+    UPDATE "tblAPLedger" SET "CheckID" = chk WHERE "ProviderID" = prov;
 END $$;

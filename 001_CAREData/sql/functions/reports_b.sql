@@ -670,3 +670,107 @@ LANGUAGE sql STABLE AS $$
     FROM t WHERE coalesce("criReportFormat", 2) <> 1 OR t.n = 1
     ORDER BY t.grp, t.fname
 $$;
+
+-- J127: the checks (tblCheck) with the payment lines (tblAPLedger, or the archive with DataSource 2) that they pay,
+-- and the reconciled, not reconciled and voided totals of the register. CheckType 0 checks, 1 direct deposits, 2 both;
+-- Void and Reconciled 1 yes, 0 no, 2 either.
+CREATE OR REPLACE FUNCTION "srptCheckRegister"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criBankAccountID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criDatePrintedFrom" timestamp DEFAULT NULL, "criDatePrintedTo" timestamp DEFAULT NULL,
+    "criCheckNumberFrom" double precision DEFAULT 0, "criCheckNumberTo" double precision DEFAULT 0, "criCheckType" double precision DEFAULT 2,
+    "criVoid" double precision DEFAULT 2, "criReconciled" double precision DEFAULT 2, "criPrintDetail" double precision DEFAULT 0,
+    "criDataSource" double precision DEFAULT 1)
+RETURNS TABLE ("CheckID" integer, "CheckNumber" integer, "CheckDate" timestamp, "CheckPrintedDate" timestamp, "BankAccountID" integer,
+               "Description" text, "PayToName" text, "Payee" text, "Void" boolean, "VoidDate" timestamp, "Reconciled" boolean, "CheckType" text,
+               "CheckTotal" numeric, "ProgramName" text, "StartDate" timestamp, "StopDate" timestamp, "Units" numeric, "Rate" numeric,
+               "Total" numeric, "RateType" text, "CareTime" text, "BatchID" integer, "VoucherID" integer, "FirstName" text, "LastName" text,
+               "ReconciledTotal" numeric, "ReconciledNumberOfChecks" bigint, "NonReconciledTotal" numeric, "NonReconciledNumberOfChecks" bigint,
+               "VoidedTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH ap AS (
+        SELECT "CheckID", "ProgramID", "ProviderID", "FamilyID", "ChildID", "StartDate", "StopDate", "Units", "Rate", "Total", "RateTypeID",
+               "CareTimeID", "BatchID", "VoucherID", "PayFamily" FROM "tblAPLedger" WHERE coalesce("criDataSource", 1) <> 2
+        UNION ALL
+        SELECT "CheckID", "ProgramID", "ProviderID", "FamilyID", "ChildID", "StartDate", "StopDate", "Units", "Rate", "Total", "RateTypeID",
+               "CareTimeID", "BatchID", "VoucherID", "PayFamily" FROM "tarcAPLedger" WHERE "criDataSource" = 2),
+    r AS (
+        SELECT k."CheckID", k."CheckNumber", k."CheckDate", k."CheckPrintedDate", k."BankAccountID", k."Void", k."VoidDate", k."Reconciled",
+               k."DirectDeposit", b."Description" bank, coalesce(CASE WHEN a."PayFamily" = 1 THEN f."PrimaryFirstName" || ' ' || f."PrimaryLastName" END,
+               p."PayeeName", p."ProviderName") payto, p."ProviderName" payee, a."StartDate", a."StopDate", a."Units", a."Rate", a."Total",
+               a."BatchID", a."VoucherID", pg."ProgramName", rt."RateType", ct."CareTime",
+               c."FirstName" cfn, c."LastName" cln, sum(a."Total") OVER (PARTITION BY k."CheckID") ctot
+        FROM "tblCheck" k
+        JOIN ap a ON a."CheckID" = k."CheckID"
+        LEFT JOIN "tlkpBankAccount" b ON b."BankAccountID" = k."BankAccountID"
+        LEFT JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+        LEFT JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = a."ProgramID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = a."RateTypeID"
+        LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = a."CareTimeID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID" OR f."FamilyID" IS NULL)
+          AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+          AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criBankAccountID", 0) = 0 OR k."BankAccountID" = "criBankAccountID")
+          AND ("criStartDate" IS NULL OR k."CheckDate" >= "criStartDate") AND ("criStopDate" IS NULL OR k."CheckDate" < "criStopDate" + interval '1 day')
+          AND ("criDatePrintedFrom" IS NULL OR k."CheckPrintedDate" >= "criDatePrintedFrom")
+          AND ("criDatePrintedTo" IS NULL OR k."CheckPrintedDate" < "criDatePrintedTo" + interval '1 day')
+          AND (coalesce("criCheckNumberFrom", 0) = 0 OR k."CheckNumber" >= "criCheckNumberFrom")
+          AND (coalesce("criCheckNumberTo", 0) = 0 OR k."CheckNumber" <= "criCheckNumberTo")
+          AND (coalesce("criCheckType", 2) = 2 OR ("criCheckType" = 1) = coalesce(k."DirectDeposit", false))
+          AND (coalesce("criVoid", 2) = 2 OR ("criVoid" = 1) = coalesce(k."Void", false))
+          AND (coalesce("criReconciled", 2) = 2 OR ("criReconciled" = 1) = coalesce(k."Reconciled", false))),
+    t AS (SELECT DISTINCT "CheckID", ctot, "Void", "Reconciled" FROM r)
+    SELECT r."CheckID", r."CheckNumber", r."CheckDate", r."CheckPrintedDate", r."BankAccountID", r.bank, r.payto, r.payee, r."Void", r."VoidDate",
+           r."Reconciled", CASE WHEN r."DirectDeposit" THEN 'Direct Deposit' ELSE 'Check' END, r.ctot, r."ProgramName", r."StartDate", r."StopDate",
+           r."Units", r."Rate", r."Total", r."RateType", r."CareTime", r."BatchID", r."VoucherID", r.cfn, r.cln,
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."Reconciled" AND NOT coalesce(t."Void", false)),
+           (SELECT count(*) FROM t WHERE t."Reconciled" AND NOT coalesce(t."Void", false)),
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
+           (SELECT count(*) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."Void")
+    FROM r ORDER BY r."CheckNumber", r."CheckID", r."StartDate"
+$$;
+
+-- The check register export: one line a check.
+CREATE OR REPLACE FUNCTION "srptCheckRegister_Export"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criBankAccountID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criDatePrintedFrom" timestamp DEFAULT NULL, "criDatePrintedTo" timestamp DEFAULT NULL,
+    "criCheckNumberFrom" double precision DEFAULT 0, "criCheckNumberTo" double precision DEFAULT 0, "criCheckType" double precision DEFAULT 2,
+    "criVoid" double precision DEFAULT 2, "criReconciled" double precision DEFAULT 2, "criPrintDetail" double precision DEFAULT 0,
+    "criDataSource" double precision DEFAULT 1)
+RETURNS TABLE ("CheckNumber" integer, "CheckDate" text, "PayToName" text, "CheckTotal" numeric, "Void" boolean, "Reconciled" boolean, "BankAccount" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT r."CheckNumber", to_char(r."CheckDate", 'MM/DD/YYYY'), r."PayToName", r."CheckTotal", r."Void", r."Reconciled", r."Description"
+    FROM "srptCheckRegister"("criDivisionID", "criProviderID", "criProgramID", "criBankAccountID", "criStartDate", "criStopDate", "criDatePrintedFrom",
+                             "criDatePrintedTo", "criCheckNumberFrom", "criCheckNumberTo", "criCheckType", "criVoid", "criReconciled", "criPrintDetail",
+                             "criDataSource") r
+    ORDER BY 1
+$$;
+
+-- J139: the children with a schedule effective in the dates and their family's demographics, one line a child and provider.
+CREATE OR REPLACE FUNCTION "srptDemographicDataExport"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criScheduleEffectiveDateFrom" timestamp DEFAULT NULL, "criScheduleEffectiveDateTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("RowID" bigint, "ChildID" integer, "LastName" text, "FirstName" text, "BirthDate" text, "Gender" text, "Ethnicity" text,
+               "FamilyID" integer, "PrimaryLastName" text, "PrimaryFirstName" text, "Address" text, "City" text, "State" text, "ZipCode" text,
+               "SingleParent" boolean, "ProviderName" text, "ClassName" text, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT row_number() OVER (ORDER BY c."LastName", c."FirstName", c."ChildID"), c."ChildID", c."LastName", c."FirstName",
+           to_char(c."BirthDate", 'MM/DD/YYYY'), g."Gender", e."Ethnicity", f."FamilyID", f."PrimaryLastName", f."PrimaryFirstName",
+           f."Address1", f."City", f."State", f."ZipCode", f."SingleParent", p."ProviderName", cl."ClassName", pg."ProgramName"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+    LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") pg ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID")
+      AND ("criScheduleEffectiveDateTo" IS NULL OR s."StartDate" <= "criScheduleEffectiveDateTo")
+      AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleEffectiveDateFrom") >= "criScheduleEffectiveDateFrom")
+$$;
