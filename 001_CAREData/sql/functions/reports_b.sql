@@ -774,3 +774,117 @@ LANGUAGE sql STABLE AS $$
       AND ("criScheduleEffectiveDateTo" IS NULL OR s."StartDate" <= "criScheduleEffectiveDateTo")
       AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleEffectiveDateFrom") >= "criScheduleEffectiveDateFrom")
 $$;
+
+-- J121/J122: CD-9608 (children in subsidized care whose schedules overlap the dates; ExceptionalNeeds 1 with a special
+-- need, 0 without, 2 all). ReportFormat 2/3: a letter a child to the family (Language 1 Spanish families only, 0 all),
+-- Copies times; 4: a mailing label a family; 1 (CD-9608B): the summary counts — section II: A served, B with the CD-9608
+-- on file, C transferred, D remaining in subsidized care; section III: those remaining by reason (A–I, the reason's
+-- order), part time (under 30 weekly hours) and all; the estimated monthly savings of the transferred — or with
+-- Detail 1 one row a child and section line.
+CREATE OR REPLACE FUNCTION "srptCD9608"("criDivisionID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criExceptionalNeeds" double precision DEFAULT 2,
+    "criReportFormat" double precision DEFAULT 2, "criLanguage" double precision DEFAULT 0, "criCopies" double precision DEFAULT 1,
+    "criDetail" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "Spanish" boolean,
+               "FirstName" text, "LastName" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyAddress1" text, "FamilyAddress2" text,
+               "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "ReportPeriodEndDate" timestamp,
+               "IIA" bigint, "IIB" bigint, "IIC" bigint, "IID" bigint,
+               "IIIAPart" bigint, "IIIBPart" bigint, "IIICPart" bigint, "IIIDPart" bigint, "IIIEPart" bigint, "IIIFPart" bigint, "IIIGPart" bigint,
+               "IIIHPart" bigint, "IIIIPart" bigint, "IIIAAll" bigint, "IIIBAll" bigint, "IIICAll" bigint, "IIIDAll" bigint, "IIIEAll" bigint,
+               "IIIFAll" bigint, "IIIGAll" bigint, "IIIHAll" bigint, "IIIIAll" bigint, "TotalEstimatedSavings" numeric,
+               "ChildID" integer, "ChildName" text, "EstimatedSavings" numeric, "Section" text, "SectionLetter" text, "SectionHeader" text,
+               "SubSection1Header" text, "SubSection2Header" text, "ID" bigint, "SectionCode" text)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT c.*, f."PrimaryFirstName", f."PrimaryLastName", f."Address1" fa1, f."Address2" fa2, f."City" fc, f."State" fs, f."ZipCode" fz, f."Spanish",
+               coalesce((SELECT max(s."WeeklyHoursRegular") FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID"), 0) < 30 part,
+               (SELECT chr(64 + count(*)::int) FROM "tlkpCD9608Reason" r WHERE r."CD9608ReasonID" <= c."CD9608ReasonForRemainingInSubsidizedCare") letter,
+               (SELECT r."CD9608Reason" FROM "tlkpCD9608Reason" r WHERE r."CD9608ReasonID" = c."CD9608ReasonForRemainingInSubsidizedCare") reason
+        FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND (coalesce("criExceptionalNeeds", 2) = 2 OR ("criExceptionalNeeds" = 1) = EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = c."ChildID"))
+          AND (coalesce("criLanguage", 0) = 0 OR f."Spanish")
+          AND EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate")),
+    a AS (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1),
+    lines AS (
+        SELECT 'II' sec, 'A' l, 'Children served' h, k."ChildID", 1 o FROM k
+        UNION ALL SELECT 'II', 'B', 'CD-9608 on file', k."ChildID", 2 FROM k WHERE k."CD9608OnFile"
+        UNION ALL SELECT 'II', 'C', 'Transferred', k."ChildID", 3 FROM k WHERE k."CD9608Transfer" = 1
+        UNION ALL SELECT 'II', 'D', 'Remaining in subsidized care', k."ChildID", 4 FROM k WHERE k.letter IS NOT NULL
+        UNION ALL SELECT 'III', k.letter, k.reason, k."ChildID", 5 FROM k WHERE k.letter IS NOT NULL
+        UNION ALL SELECT 'IV', 'A', 'Estimated savings', k."ChildID", 6 FROM k WHERE k."CD9608Transfer" = 1),
+    n AS (SELECT count(*) FILTER (WHERE x.sec = 'III' AND x.l = y.l AND k.part) p, count(*) FILTER (WHERE x.sec = 'III' AND x.l = y.l) al, y.l
+          FROM (SELECT chr(64 + g) l FROM generate_series(1, 9) g) y LEFT JOIN lines x ON x.l = y.l LEFT JOIN k ON k."ChildID" = x."ChildID" GROUP BY y.l),
+    summary AS (
+        SELECT (SELECT count(*) FROM lines WHERE sec = 'II' AND l = 'A') iia, (SELECT count(*) FROM lines WHERE sec = 'II' AND l = 'B') iib,
+               (SELECT count(*) FROM lines WHERE sec = 'II' AND l = 'C') iic, (SELECT count(*) FROM lines WHERE sec = 'II' AND l = 'D') iid,
+               (SELECT coalesce(sum(k."CD9608EstimatedMonthlySavings"), 0) FROM k WHERE k."CD9608Transfer" = 1) sav)
+    SELECT a."AgencyName", a."Address1", a."Address2", a."City", a."State", a."ZipCode", k."Spanish", k."FirstName", k."LastName",
+           k."PrimaryFirstName", k."PrimaryLastName", k.fa1, k.fa2, k.fc, k.fs, k.fz, "criStopDate",
+           NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint,
+           NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint, NULL::bigint,
+           NULL::bigint, NULL::bigint, NULL::numeric, k."ChildID", k."FirstName" || ' ' || k."LastName", NULL::numeric, NULL, NULL, NULL, NULL, NULL,
+           NULL::bigint, NULL
+    FROM k CROSS JOIN a CROSS JOIN generate_series(1, greatest(coalesce("criCopies", 1), 1)::int) copy
+    WHERE "criReportFormat" IN (2, 3)
+       OR ("criReportFormat" = 4 AND k."ChildID" = (SELECT min(x."ChildID") FROM k x WHERE x."FamilyID" = k."FamilyID") AND copy = 1)
+    UNION ALL
+    SELECT a."AgencyName", a."Address1", a."Address2", a."City", a."State", a."ZipCode", NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL,
+           "criStopDate", s.iia, s.iib, s.iic, s.iid,
+           (SELECT p FROM n WHERE n.l = 'A'), (SELECT p FROM n WHERE n.l = 'B'), (SELECT p FROM n WHERE n.l = 'C'), (SELECT p FROM n WHERE n.l = 'D'),
+           (SELECT p FROM n WHERE n.l = 'E'), (SELECT p FROM n WHERE n.l = 'F'), (SELECT p FROM n WHERE n.l = 'G'), (SELECT p FROM n WHERE n.l = 'H'),
+           (SELECT p FROM n WHERE n.l = 'I'), (SELECT al FROM n WHERE n.l = 'A'), (SELECT al FROM n WHERE n.l = 'B'), (SELECT al FROM n WHERE n.l = 'C'),
+           (SELECT al FROM n WHERE n.l = 'D'), (SELECT al FROM n WHERE n.l = 'E'), (SELECT al FROM n WHERE n.l = 'F'), (SELECT al FROM n WHERE n.l = 'G'),
+           (SELECT al FROM n WHERE n.l = 'H'), (SELECT al FROM n WHERE n.l = 'I'), s.sav,
+           x."ChildID", k."FirstName" || ' ' || k."LastName", CASE WHEN x.sec = 'IV' THEN k."CD9608EstimatedMonthlySavings" END, x.sec, x.l,
+           'Section ' || x.sec, x.h, CASE WHEN x.sec = 'III' THEN CASE WHEN k.part THEN 'Part time' ELSE 'Full time' END END,
+           row_number() OVER (ORDER BY x.o, x.l, k."LastName"), x.sec || x.l || CASE WHEN x.sec = 'III' AND k.part THEN 'Part' WHEN x.sec = 'III' THEN 'All' ELSE '' END
+    FROM summary s CROSS JOIN a
+    LEFT JOIN lines x ON "criDetail" = 1
+    LEFT JOIN k ON k."ChildID" = x."ChildID"
+    WHERE "criReportFormat" = 1
+    ORDER BY 8, 9
+$$;
+
+-- J131: the template report's one row: the report asked for and the agency's heading.
+CREATE OR REPLACE FUNCTION "srptTemplate"("criReportID" double precision DEFAULT 0, "criReportName" text DEFAULT NULL)
+RETURNS TABLE ("ReportID" integer, "ReportName" text, "AgencyName" text, "Address" text, "Phone" text)
+LANGUAGE sql STABLE AS $$
+    SELECT "criReportID"::int, "criReportName", a."AgencyName", concat_ws(', ', a."Address1", a."City", a."State" || ' ' || a."ZipCode"), a."Phone"
+    FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1
+$$;
+
+-- J136: the contracting data form of each child of the list (comma-separated IDs) with its family, its school-age
+-- data, the provider (criProviderID, else the child's latest schedule's) and the user; Blank 1 keeps only the headings.
+CREATE OR REPLACE FUNCTION "srptContractingData_CARENET"("criChildIDList" text DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criCalledFrom" double precision DEFAULT 1, "criBlank" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "Gender" text, "BirthDate" timestamp, "ChildAge" integer, "SchoolName" text,
+               "SchoolTrack" text, "ProgramID" integer, "HasFamilyFee" boolean, "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text,
+               "FamilyAddress1" text, "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "PrimaryHomePhone" text,
+               "AgencyName" text, "PhoneNumber" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Phone" text, "Contact" text,
+               "LFCH" boolean, "LECCC" boolean, "LCCC" boolean, "LENonRelative" boolean, "LEELIGRelative" boolean, "UserName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."FirstName", c."LastName", g."Gender", c."BirthDate", date_part('year', age(now(), c."BirthDate"))::int, NULL::text, NULL::text,
+           (SELECT s."ProgramID" FROM "tblSchedule" x, "rptbScheduleProgram"(x."ScheduleID") s WHERE x."ChildID" = c."ChildID" ORDER BY x."StartDate" DESC LIMIT 1),
+           NOT coalesce(f."WaiveFee", false), f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."Address1", f."Address2", f."City", f."State",
+           f."ZipCode", f."PrimaryHomePhone", a."AgencyName", a."Phone", p."ProviderID", p."ProviderName", p."ProviderAPID", p."Address1", p."Address2",
+           p."City", p."State", p."ZipCode", p."Phone", p."Contact", ty."ProviderTypeCode" = 'FCCH', ty."ProviderTypeCode" = 'LECCC',
+           ty."ProviderTypeCode" = 'LCCC', ty."ProviderTypeCode" = 'LENR', p."Relative", u."FirstName" || ' ' || u."LastName"
+    FROM "tblChild" c
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblProvider" p WHERE p."ProviderID" = coalesce(nullif("criProviderID", 0),
+                       (SELECT s."ProviderID" FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" ORDER BY s."StartDate" DESC LIMIT 1))) p ON true
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = "criUserID"
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    WHERE coalesce("criBlank", 0) = 0
+      AND c."ChildID" = ANY (string_to_array(replace(coalesce("criChildIDList", ''), ' ', ''), ',')::int[])
+    UNION ALL
+    SELECT NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, a."AgencyName", a."Phone",
+           NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL
+    FROM (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a WHERE "criBlank" = 1
+$$;
