@@ -888,3 +888,85 @@ LANGUAGE sql STABLE AS $$
            NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL, NULL
     FROM (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a WHERE "criBlank" = 1
 $$;
+
+-- A family's income and fee record in force on a date.
+CREATE OR REPLACE FUNCTION "rptbIncomeFee"(fam integer, d timestamp)
+RETURNS SETOF "tblFamilyIncomeFeeHistory"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = fam AND h."EffectiveDate" <= coalesce(d, now())
+    ORDER BY h."EffectiveDate" DESC LIMIT 1
+$$;
+
+-- J124: CDD-801B for a family and month: the family's record (income and size in force, the fee billed in the month,
+-- its income by kind, its programs) under the agency's heading.
+CREATE OR REPLACE FUNCTION "srptCDD801B"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criUseHeader" boolean DEFAULT false)
+RETURNS TABLE ("CaseNumber" text, "PrimarySSN" text, "PrimaryLastName" text, "TANF" boolean, "Percentile" numeric, "ReasonReceiving" text,
+               "ProgramString" text, "FIPSCode" text, "SingleParent" boolean, "MonthlyChildCareFamilyFee" numeric, "Income" numeric,
+               "Employment" numeric, "CalWORKs" numeric, "Housing" numeric, "FoodStamp" numeric, "OtherFederal" numeric, "CPS" boolean,
+               "FamilySize" smallint, "OtherIncome" numeric, "Contact" text, "Phone" text, "FaxNumber" text, "AgencyName" text,
+               "AgencyAddress" text, "EMail" text, "City" text, "Zip" text, "ZipCode" text, "FirstServedDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH inc AS (
+        SELECT i."IncomeAmount" amt, upper(coalesce(s."IncomeSource", '')) src FROM "rptbIncomeFee"("criFamilyID"::int, "criStopDate") h
+        JOIN "tlnkFamilyIncome" i ON i."IncomeFeeID" = h."IncomeFeeID" LEFT JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID")
+    SELECT f."CaseNumber", f."PrimarySSN", f."PrimaryLastName", coalesce(f."OnAid", false), h."Percentile",
+           CASE WHEN f."OnAid" THEN 'CalWORKs' ELSE 'Income eligible' END,
+           (SELECT string_agg(DISTINCT coalesce(p."ProgramCode", p."ProgramName"), ',') FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID",
+                   "rptbScheduleProgram"(s."ScheduleID") p WHERE c."FamilyID" = f."FamilyID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"),
+           a."FIPSCode", f."SingleParent",
+           (SELECT coalesce(sum(l."Total"), 0) FROM "tblARLedger" l WHERE l."FamilyID" = f."FamilyID" AND coalesce(l."Total", 0) > 0 AND NOT coalesce(l."Void", false)
+                   AND l."StartDate" <= "criStopDate" AND coalesce(l."StopDate", l."StartDate") >= "criStartDate"),
+           h."IncomeTotal",
+           (SELECT sum(amt) FROM inc WHERE src LIKE '%EMPLOY%' OR src LIKE '%WAGE%'), (SELECT sum(amt) FROM inc WHERE src LIKE '%CALWORKS%' OR src LIKE '%TANF%'),
+           (SELECT sum(amt) FROM inc WHERE src LIKE '%HOUSING%'), (SELECT sum(amt) FROM inc WHERE src LIKE '%FOOD%'),
+           (SELECT sum(amt) FROM inc WHERE src LIKE '%FEDERAL%'), false, coalesce(h."Report801Aand801BSize", h."Size"),
+           (SELECT sum(amt) FROM inc WHERE NOT (src LIKE '%EMPLOY%' OR src LIKE '%WAGE%' OR src LIKE '%CALWORKS%' OR src LIKE '%TANF%' OR src LIKE '%HOUSING%'
+                                               OR src LIKE '%FOOD%' OR src LIKE '%FEDERAL%')),
+           a."Contact", a."Phone", a."FaxNumber", a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."EmailAddress", a."City", a."ZipCode",
+           f."ZipCode", f."FirstServedDate"
+    FROM "tblFamily" f
+    LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", "criStopDate") h ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+-- The family's children served in the month.
+CREATE OR REPLACE FUNCTION "srptCDD801B_Child"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("LastName" text, "FirstName" text, "Ethnicity" text, "Indian" boolean, "Asian" boolean, "Black" boolean, "Hawaiian" boolean,
+               "Caucasian" boolean, "Gender" text, "BirthDate" timestamp, "HasIEP" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT c."LastName", c."FirstName", e."Ethnicity", e."Ethnicity" ILIKE '%indian%', e."Ethnicity" ILIKE '%asian%', e."Ethnicity" ILIKE '%black%',
+           e."Ethnicity" ILIKE '%hawaii%', e."Ethnicity" ILIKE '%white%' OR e."Ethnicity" ILIKE '%caucasian%', g."GenderCode", c."BirthDate",
+           EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = c."ChildID")
+    FROM "tblChild" c
+    LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    WHERE c."FamilyID" = "criFamilyID"
+      AND EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate")
+    ORDER BY c."BirthDate"
+$$;
+
+-- The family's children's schedules in the month: program, provider, the hours of care (weekly hours × weeks of the
+-- month in the schedule) and what the provider was paid for the month.
+CREATE OR REPLACE FUNCTION "srptCDD801B_ChildSchedule"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("LastName" text, "FirstName" text, "ProgramCode" text, "TypeOfCareCode" text, "AccreditationStatus" text, "TotalMonthlyHours" numeric,
+               "ZipCode" text, "Total" numeric, "QRISParticipation" text, "ProviderAddress" text, "ProviderCityState" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."LastName", c."FirstName", p."ProgramCode", ty."ProviderTypeCode", pr."AccreditationStatusID"::text,
+           round(coalesce(s."WeeklyHoursRegular", 0) * ((least(coalesce(s."StopDate", "criStopDate"), "criStopDate")::date - greatest(s."StartDate", "criStartDate")::date + 1) / 7.0), 2),
+           pr."ZipCode",
+           (SELECT coalesce(sum(l."Total"), 0) FROM "tblAPLedger" l WHERE l."ScheduleID" = s."ScheduleID" AND NOT coalesce(l."Void", false)
+                   AND l."StartDate" <= "criStopDate" AND coalesce(l."StopDate", l."StartDate") >= "criStartDate"),
+           q."Description", concat_ws(' ', pr."Address1", pr."Address2"), pr."City" || ', ' || pr."State"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = pr."ProviderTypeID"
+    LEFT JOIN "tlkpQRISParticipation" q ON q."ID" = pr."QRISParticipationID"
+    LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") p ON true
+    WHERE c."FamilyID" = "criFamilyID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
+    ORDER BY c."BirthDate", s."StartDate"
+$$;
