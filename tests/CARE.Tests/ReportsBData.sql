@@ -1,6 +1,7 @@
 -- Rows for the report tests of ReportsBTests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
 -- certificate status on the schedule, a family note, an enhanced referral, an evening schedule line, an emergency
--- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check.
+-- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, and the
+-- agency's CDD-801A income limit option if it has none.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -46,4 +47,6 @@ BEGIN
     INSERT INTO "tblCheck" ("CheckID", "CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
     VALUES (chk, 70000 + chk, 0, '2026-03-06', '2026-03-06', false, false, true);
     UPDATE "tblAPLedger" SET "CheckID" = chk WHERE "ProviderID" = prov;
+    INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+    SELECT (SELECT coalesce(max("OptionID"), 0) + 1 FROM "tlkpOption"), '801ASMI', '85' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = '801ASMI');
 END $$;

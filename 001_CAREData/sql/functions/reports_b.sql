@@ -798,7 +798,8 @@ LANGUAGE sql STABLE AS $$
     WITH k AS (
         SELECT c.*, f."PrimaryFirstName", f."PrimaryLastName", f."Address1" fa1, f."Address2" fa2, f."City" fc, f."State" fs, f."ZipCode" fz, f."Spanish",
                coalesce((SELECT max(s."WeeklyHoursRegular") FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID"), 0) < 30 part,
-               (SELECT chr(64 + count(*)::int) FROM "tlkpCD9608Reason" r WHERE r."CD9608ReasonID" <= c."CD9608ReasonForRemainingInSubsidizedCare") letter,
+               (SELECT chr(64 + count(*)::int) FROM "tlkpCD9608Reason" r WHERE r."CD9608ReasonID" <= c."CD9608ReasonForRemainingInSubsidizedCare"
+                HAVING count(*) > 0) letter,
                (SELECT r."CD9608Reason" FROM "tlkpCD9608Reason" r WHERE r."CD9608ReasonID" = c."CD9608ReasonForRemainingInSubsidizedCare") reason
         FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
@@ -969,4 +970,177 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") p ON true
     WHERE c."FamilyID" = "criFamilyID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
     ORDER BY c."BirthDate", s."StartDate"
+$$;
+
+-- J142: the enrollment and attendance register of a month: a row a child and classroom with the mark of each scheduled
+-- weekday in the calendar grid (week 1–6, Monday–Friday: P present, E excused absence, A absence), the day of the
+-- month of each grid cell (Day1–Day42, Sunday first), and the days of enrollment, attendance, absence and best interest
+-- (excused absences) of the month and of the fiscal year before it.
+CREATE OR REPLACE FUNCTION "srptEnrollmentAttendanceRegister"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "ProviderID" integer, "ProviderName" text, "ClassName" text,
+               "ClassroomTeacherName" text, "ProgramID" integer, "ProgramName" text, "MonthYear" text, "AgencyName" text, "Division" text,
+               "DaysOfEnrollment" bigint, "DaysOfAttendance" bigint, "DaysOfAbsence" bigint, "DaysOfBestInterest" bigint,
+               "PreviousBestInterestDays" bigint, "TotalDaysOfBestInterest" bigint, "Monday1" text, "Tuesday1" text, "Wednesday1" text, "Thursday1" text, "Friday1" text, "Monday2" text, "Tuesday2" text, "Wednesday2" text, "Thursday2" text, "Friday2" text, "Monday3" text, "Tuesday3" text, "Wednesday3" text, "Thursday3" text, "Friday3" text, "Monday4" text, "Tuesday4" text, "Wednesday4" text, "Thursday4" text, "Friday4" text, "Monday5" text, "Tuesday5" text, "Wednesday5" text, "Thursday5" text, "Friday5" text, "Monday6" text, "Tuesday6" text, "Wednesday6" text, "Thursday6" text, "Friday6" text, "Day1" integer, "Day2" integer, "Day3" integer, "Day4" integer, "Day5" integer, "Day6" integer, "Day7" integer, "Day8" integer, "Day9" integer, "Day10" integer, "Day11" integer, "Day12" integer, "Day13" integer, "Day14" integer, "Day15" integer, "Day16" integer, "Day17" integer, "Day18" integer, "Day19" integer, "Day20" integer, "Day21" integer, "Day22" integer, "Day23" integer, "Day24" integer, "Day25" integer, "Day26" integer, "Day27" integer, "Day28" integer, "Day29" integer, "Day30" integer, "Day31" integer, "Day32" integer, "Day33" integer, "Day34" integer, "Day35" integer, "Day36" integer, "Day37" integer, "Day38" integer, "Day39" integer, "Day40" integer, "Day41" integer, "Day42" integer,
+               "Cri_StartDate" timestamp, "Cri_StopDate" timestamp, "Cri_DivisionName" text, "Cri_ProgramGroup" text, "Cri_Program" text,
+               "Cri_Provider" text, "Cri_Classroom" text, "Cri_DataSource" text)
+LANGUAGE sql STABLE AS $$
+    WITH m AS (SELECT g, extract(dow FROM date_trunc('month', "criStartDate")) + extract(day FROM g) k
+               FROM generate_series(date_trunc('month', "criStartDate"), date_trunc('month', "criStartDate") + interval '1 month' - interval '1 day', interval '1 day') g),
+    x AS (SELECT a.*, ((extract(day FROM a.d)::int + extract(dow FROM date_trunc('month', a.d))::int - 1) / 7) + 1 w, extract(dow FROM a.d)::int dow,
+                 CASE WHEN a."Attended" THEN 'P' WHEN a."Excused" THEN 'E' ELSE 'A' END mark
+          FROM "rptaAttendanceDays"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID", "criProgramGroupID",
+                                    "criProgramID", "criDataSource"::integer) a
+          WHERE "rptbScheduleInProgram"(a."ScheduleID", "criProgramID", "criProgramGroupID")),
+    prior AS (SELECT a."ChildID", a."ClassroomID", count(*) FILTER (WHERE NOT a."Attended" AND a."Excused") n
+              FROM "rptaAttendanceDays"(make_date(extract(year FROM "criStartDate" - interval '6 months')::int, 7, 1)::timestamp, "criStartDate" - interval '1 day',
+                                        "criDivisionID", 0, "criProviderID", "criClassroomID", "criProgramGroupID", "criProgramID", "criDataSource"::integer) a
+              GROUP BY 1, 2)
+    SELECT c."ChildID", c."LastName", c."FirstName", p."ProviderID", p."ProviderName", cl."ClassName", cl."Description", pg."ProgramID", pg."ProgramName",
+           to_char("criStartDate", 'FMMonth YYYY'), (SELECT "AgencyName" FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1), dv."Division",
+           count(*), count(*) FILTER (WHERE x."Attended"), count(*) FILTER (WHERE NOT x."Attended"), count(*) FILTER (WHERE NOT x."Attended" AND x."Excused"),
+           coalesce(max(pr.n), 0), coalesce(max(pr.n), 0) + count(*) FILTER (WHERE NOT x."Attended" AND x."Excused"),
+           max(CASE WHEN x.w = 1 AND x.dow = 1 THEN x.mark END) "Monday1", max(CASE WHEN x.w = 1 AND x.dow = 2 THEN x.mark END) "Tuesday1", max(CASE WHEN x.w = 1 AND x.dow = 3 THEN x.mark END) "Wednesday1", max(CASE WHEN x.w = 1 AND x.dow = 4 THEN x.mark END) "Thursday1", max(CASE WHEN x.w = 1 AND x.dow = 5 THEN x.mark END) "Friday1", max(CASE WHEN x.w = 2 AND x.dow = 1 THEN x.mark END) "Monday2", max(CASE WHEN x.w = 2 AND x.dow = 2 THEN x.mark END) "Tuesday2", max(CASE WHEN x.w = 2 AND x.dow = 3 THEN x.mark END) "Wednesday2", max(CASE WHEN x.w = 2 AND x.dow = 4 THEN x.mark END) "Thursday2", max(CASE WHEN x.w = 2 AND x.dow = 5 THEN x.mark END) "Friday2", max(CASE WHEN x.w = 3 AND x.dow = 1 THEN x.mark END) "Monday3", max(CASE WHEN x.w = 3 AND x.dow = 2 THEN x.mark END) "Tuesday3", max(CASE WHEN x.w = 3 AND x.dow = 3 THEN x.mark END) "Wednesday3", max(CASE WHEN x.w = 3 AND x.dow = 4 THEN x.mark END) "Thursday3", max(CASE WHEN x.w = 3 AND x.dow = 5 THEN x.mark END) "Friday3", max(CASE WHEN x.w = 4 AND x.dow = 1 THEN x.mark END) "Monday4", max(CASE WHEN x.w = 4 AND x.dow = 2 THEN x.mark END) "Tuesday4", max(CASE WHEN x.w = 4 AND x.dow = 3 THEN x.mark END) "Wednesday4", max(CASE WHEN x.w = 4 AND x.dow = 4 THEN x.mark END) "Thursday4", max(CASE WHEN x.w = 4 AND x.dow = 5 THEN x.mark END) "Friday4", max(CASE WHEN x.w = 5 AND x.dow = 1 THEN x.mark END) "Monday5", max(CASE WHEN x.w = 5 AND x.dow = 2 THEN x.mark END) "Tuesday5", max(CASE WHEN x.w = 5 AND x.dow = 3 THEN x.mark END) "Wednesday5", max(CASE WHEN x.w = 5 AND x.dow = 4 THEN x.mark END) "Thursday5", max(CASE WHEN x.w = 5 AND x.dow = 5 THEN x.mark END) "Friday5", max(CASE WHEN x.w = 6 AND x.dow = 1 THEN x.mark END) "Monday6", max(CASE WHEN x.w = 6 AND x.dow = 2 THEN x.mark END) "Tuesday6", max(CASE WHEN x.w = 6 AND x.dow = 3 THEN x.mark END) "Wednesday6", max(CASE WHEN x.w = 6 AND x.dow = 4 THEN x.mark END) "Thursday6", max(CASE WHEN x.w = 6 AND x.dow = 5 THEN x.mark END) "Friday6",
+           (SELECT extract(day FROM g)::int FROM m WHERE m.k = 1) "Day1", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 2) "Day2", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 3) "Day3", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 4) "Day4", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 5) "Day5", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 6) "Day6", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 7) "Day7", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 8) "Day8", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 9) "Day9", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 10) "Day10", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 11) "Day11", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 12) "Day12", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 13) "Day13", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 14) "Day14", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 15) "Day15", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 16) "Day16", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 17) "Day17", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 18) "Day18", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 19) "Day19", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 20) "Day20", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 21) "Day21", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 22) "Day22", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 23) "Day23", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 24) "Day24", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 25) "Day25", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 26) "Day26", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 27) "Day27", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 28) "Day28", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 29) "Day29", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 30) "Day30", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 31) "Day31", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 32) "Day32", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 33) "Day33", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 34) "Day34", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 35) "Day35", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 36) "Day36", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 37) "Day37", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 38) "Day38", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 39) "Day39", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 40) "Day40", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 41) "Day41", (SELECT extract(day FROM g)::int FROM m WHERE m.k = 42) "Day42",
+           "criStartDate", "criStopDate", (SELECT "Division" FROM "tlkpDivision" WHERE "DivisionID" = "criDivisionID"),
+           (SELECT "ProgramGroup" FROM "tlkpProgramGroup" WHERE "ProgramGroupID" = "criProgramGroupID"),
+           (SELECT "ProgramName" FROM "tblProgram" WHERE "ProgramID" = "criProgramID"), (SELECT "ProviderName" FROM "tblProvider" WHERE "ProviderID" = "criProviderID"),
+           (SELECT "ClassName" FROM "tblClassroom" WHERE "ClassroomID" = "criClassroomID"), CASE WHEN "criDataSource" = 2 THEN 'Archive' ELSE 'Current' END
+    FROM x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tlkpDivision" dv ON dv."DivisionID" = f."DivisionID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    LEFT JOIN "tblProgram" pg ON pg."ProgramID" = x."ProgramID"
+    LEFT JOIN prior pr ON pr."ChildID" = x."ChildID" AND pr."ClassroomID" IS NOT DISTINCT FROM x."ClassroomID"
+    GROUP BY c."ChildID", p."ProviderID", cl."ClassroomID", pg."ProgramID", dv."Division"
+    ORDER BY p."ProviderName", cl."ClassName", pg."ProgramName", c."LastName", c."FirstName"
+$$;
+
+-- The register's totals sub-report: the same rows, each counting one referral, under their division.
+CREATE OR REPLACE FUNCTION "srptEnrollmentAttendanceRegister_SubReport"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 0)
+RETURNS TABLE ("Division" text, "ProviderName" text, "LastName" text, "FirstName" text, "ReferralCount" integer, "DaysOfEnrollment" bigint,
+               "DaysOfAttendance" bigint, "DaysOfAbsence" bigint, "DaysOfBestInterest" bigint, "PreviousBestInterestDays" bigint,
+               "TotalDaysOfBestInterest" bigint, "Monday1" text, "Tuesday1" text, "Wednesday1" text, "Thursday1" text, "Friday1" text, "Monday2" text, "Tuesday2" text, "Wednesday2" text, "Thursday2" text, "Friday2" text, "Monday3" text, "Tuesday3" text, "Wednesday3" text, "Thursday3" text, "Friday3" text, "Monday4" text, "Tuesday4" text, "Wednesday4" text, "Thursday4" text, "Friday4" text, "Monday5" text, "Tuesday5" text, "Wednesday5" text, "Thursday5" text, "Friday5" text, "Monday6" text, "Tuesday6" text, "Wednesday6" text, "Thursday6" text, "Friday6" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."Division", r."ProviderName", r."LastName", r."FirstName", 1, r."DaysOfEnrollment", r."DaysOfAttendance", r."DaysOfAbsence",
+           r."DaysOfBestInterest", r."PreviousBestInterestDays", r."TotalDaysOfBestInterest", r."Monday1", r."Tuesday1", r."Wednesday1", r."Thursday1", r."Friday1", r."Monday2", r."Tuesday2", r."Wednesday2", r."Thursday2", r."Friday2", r."Monday3", r."Tuesday3", r."Wednesday3", r."Thursday3", r."Friday3", r."Monday4", r."Tuesday4", r."Wednesday4", r."Thursday4", r."Friday4", r."Monday5", r."Tuesday5", r."Wednesday5", r."Thursday5", r."Friday5", r."Monday6", r."Tuesday6", r."Wednesday6", r."Thursday6", r."Friday6"
+    FROM "srptEnrollmentAttendanceRegister"("criDivisionID", "criStartDate", "criStopDate", "criProgramGroupID", "criProgramID", "criProviderID",
+                                            "criClassroomID", "criDataSource") r
+    ORDER BY r."Division", r."ProviderName", r."LastName"
+$$;
+
+-- J123: CDD-801A, the month's child care population: one line a child served in the month by the program group's
+-- programs (attendance or archive with DataSource 2 need not exist: a schedule in the month serves), with the
+-- family's size, income, its rank against the state median (percentile), and the care. ExcludePrivate leaves out
+-- families not certified.
+CREATE OR REPLACE FUNCTION "srptCDD801A_Export"("criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criDataSource" double precision DEFAULT 1, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criExcludePrivate" boolean DEFAULT false, "criIncludeChild" boolean DEFAULT true)
+RETURNS TABLE ("FamilyID" integer, "CaseNumber" text, "ChildID" integer, "LastName" text, "FirstName" text, "BirthDate" text, "Gender" text,
+               "Ethnicity" text, "FamilySize" smallint, "MonthlyIncome" numeric, "Percentile" numeric, "ProgramCode" text, "TypeOfCareCode" text,
+               "ZipCode" text, "MonthlyHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (c."ChildID") f."FamilyID", f."CaseNumber", c."ChildID", c."LastName", c."FirstName", to_char(c."BirthDate", 'MMDDYYYY'), g."GenderCode",
+           e."EthnicityCode", coalesce(h."Report801Aand801BSize", h."Size"), h."IncomeTotal", h."Percentile", p."ProgramCode", ty."ProviderTypeCode",
+           f."ZipCode",
+           round(coalesce(s."WeeklyHoursRegular", 0) * ((least(coalesce(s."StopDate", "criStopDate"), "criStopDate")::date - greatest(s."StartDate", "criStartDate")::date + 1) / 7.0), 2)
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = pr."ProviderTypeID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+    LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") p ON true
+    LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", "criStopDate") h ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND "rptbScheduleInProgram"(s."ScheduleID", 0, "criProgramGroupID")
+      AND (NOT coalesce("criExcludePrivate", false) OR f."Certified")
+      AND coalesce("criIncludeChild", true)
+      AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
+    ORDER BY c."ChildID", s."StartDate" DESC
+$$;
+
+-- A child's food program category on a date from the family's income record in force and the eligibility scale:
+-- F free, R reduced, B base (paid).
+CREATE OR REPLACE FUNCTION "rptbFoodCategory"(fam integer, d timestamp) RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT CASE WHEN h."WaiveFoodProgramEligibility" THEN 'F' ELSE upper(left(st."FoodProgramEligibilityStatus", 1)) END
+                     FROM "rptbIncomeFee"(fam, d) h
+                     LEFT JOIN LATERAL (SELECT e.* FROM "tlkpFoodProgramEligibility" e WHERE e."EffectiveDate" <= d AND e."FamilySize" = coalesce(h."FoodProgramSize", h."Size")
+                                        AND coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal") BETWEEN e."IncomeStart" AND e."IncomeStop"
+                                        ORDER BY e."EffectiveDate" DESC LIMIT 1) e ON true
+                     LEFT JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = e."FoodProgramEligibilityStatusID"
+                     WHERE upper(left(st."FoodProgramEligibilityStatus", 1)) IN ('F', 'R') OR h."WaiveFoodProgramEligibility"), 'B')
+$$;
+
+-- J130: the CACFP claim of a month from the attendance (archive with DataSource 2) of children not excluded from the
+-- food program, with the holidays and the providers' non-operational days left out when asked: children enrolled and
+-- meals served (breakfast, lunch, supper, supplements) by category, days served, average daily participation, sites.
+-- With criDetailReport 1, the lines behind them: section 6 the days served, 7 each child enrolled by category
+-- (subsection 1 free, 2 reduced, 3 base), 10 each meal by meal and category (subsections 1–12), with their counts.
+CREATE OR REPLACE FUNCTION "srptChildAndAdultCareFoodProgram"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1, "criExcludeHolidays" boolean DEFAULT false,
+    "criExcludeNonOperationalDays" boolean DEFAULT false, "criDetailReport" double precision DEFAULT 0)
+RETURNS TABLE ("EligibileFreeMeals" bigint, "EligibileReducedMeals" bigint, "EligibileBaseMeals" bigint, "BreakFastFree" bigint, "BreakFastReduced" bigint, "BreakFastBase" bigint, "LunchFree" bigint, "LunchReduced" bigint, "LunchBase" bigint, "SupperFree" bigint, "SupperReduced" bigint, "SupperBase" bigint, "SupplementsFree" bigint, "SupplementsReduced" bigint, "SupplementsBase" bigint,
+               "NumberOfDaysServiced" bigint, "AverageDailyParticipation" numeric, "NumberOfApprovedSites" bigint,
+               "Section" text, "SectionID" integer, "SectionCounter" bigint, "SubSectionID" integer, "SubSection" text, "SubSectionCounter" bigint,
+               "CalendarDate" timestamp, "S" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+               "FamilyID" integer, "FamilyName" text, "Section6Count" bigint, "Section7Count" bigint, "Section8Count" bigint, "Section10Count" bigint,
+               "Section7SubSection1Count" bigint, "Section7SubSection2Count" bigint, "Section7SubSection3Count" bigint, "Section10SubSection1Count" bigint, "Section10SubSection2Count" bigint, "Section10SubSection3Count" bigint, "Section10SubSection4Count" bigint, "Section10SubSection5Count" bigint, "Section10SubSection6Count" bigint, "Section10SubSection7Count" bigint, "Section10SubSection8Count" bigint, "Section10SubSection9Count" bigint, "Section10SubSection10Count" bigint, "Section10SubSection11Count" bigint, "Section10SubSection12Count" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT a."ChildID", a."ProviderID", a."AttendanceDate"::date dt, a."Breakfast", a."Lunch", a."Dinner", a."Snack", c."FamilyID",
+               "rptbFoodCategory"(c."FamilyID", a."AttendanceDate") cat
+        FROM (SELECT "ChildID", "ProviderID", "AttendanceDate", "Breakfast", "Lunch", "Dinner", "Snack" FROM "tblAttendance" WHERE coalesce("criDataSource", 1) <> 2
+              UNION ALL
+              SELECT "ChildID", "ProviderID", "AttendanceDate", "Breakfast", "Lunch", "Dinner", "Snack" FROM "tblAttendanceHistory" WHERE "criDataSource" = 2) a
+        JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE a."AttendanceDate" >= "criStartDate" AND a."AttendanceDate" < "criStopDate" + interval '1 day'
+          AND NOT coalesce(c."ExcludeFromFoodProgram", false)
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblSchedule" s JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+                                                          WHERE s."ChildID" = a."ChildID" AND sd."ProgramID" = "criProgramID"))
+          AND NOT (coalesce("criExcludeHolidays", false) AND EXISTS (SELECT 1 FROM "tlkpHoliday" h WHERE h."HolidayDate"::date = a."AttendanceDate"::date))
+          AND NOT (coalesce("criExcludeNonOperationalDays", false) AND EXISTS (SELECT 1 FROM "tlnkProviderNonOperationalDays" n
+                   WHERE n."ProviderID" = a."ProviderID" AND n."NonOperationalDate"::date = a."AttendanceDate"::date))),
+    s AS (
+        SELECT count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'F') ef, count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'R') er,
+               count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'B') eb, count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'F'), count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'R'), count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'B'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'F'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'R'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'B'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'F'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'R'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'B'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'F'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'R'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'B'),
+               count(DISTINCT d.dt) days, round(count(*)::numeric / nullif(count(DISTINCT d.dt), 0), 2) adp, count(DISTINCT d."ProviderID") sites FROM d),
+    lines AS (
+        SELECT 6 sec, 'Days served' secn, 0 sub, NULL::text subn, x.dt, NULL::integer "ChildID", NULL::integer "ProviderID", NULL::integer "FamilyID"
+        FROM (SELECT DISTINCT dt FROM d) x
+        UNION ALL
+        SELECT DISTINCT 7, 'Children enrolled', CASE d.cat WHEN 'F' THEN 1 WHEN 'R' THEN 2 ELSE 3 END,
+               CASE d.cat WHEN 'F' THEN 'Free' WHEN 'R' THEN 'Reduced' ELSE 'Base' END, NULL::date, d."ChildID", d."ProviderID", d."FamilyID" FROM d
+        UNION ALL
+        SELECT 10, 'Meals served', (m.i - 1) * 3 + CASE d.cat WHEN 'F' THEN 1 WHEN 'R' THEN 2 ELSE 3 END,
+               m.n || ' ' || CASE d.cat WHEN 'F' THEN 'Free' WHEN 'R' THEN 'Reduced' ELSE 'Base' END, d.dt, d."ChildID", d."ProviderID", d."FamilyID"
+        FROM d CROSS JOIN (VALUES (1, 'Breakfast'), (2, 'Lunch'), (3, 'Snack'), (4, 'Supper')) m(i, n)
+        WHERE CASE m.i WHEN 1 THEN d."Breakfast" WHEN 2 THEN d."Lunch" WHEN 3 THEN d."Snack" ELSE d."Dinner" END),
+    det AS (
+        SELECT l.*, count(*) FILTER (WHERE sec = 6) OVER () c6, count(*) FILTER (WHERE sec = 7) OVER () c7, 0::bigint c8,
+               count(*) FILTER (WHERE sec = 10) OVER () c10, count(*) FILTER (WHERE sec = 7 AND sub = 1) OVER () "Section7SubSection1Count", count(*) FILTER (WHERE sec = 7 AND sub = 2) OVER () "Section7SubSection2Count", count(*) FILTER (WHERE sec = 7 AND sub = 3) OVER () "Section7SubSection3Count", count(*) FILTER (WHERE sec = 10 AND sub = 1) OVER () "Section10SubSection1Count", count(*) FILTER (WHERE sec = 10 AND sub = 2) OVER () "Section10SubSection2Count", count(*) FILTER (WHERE sec = 10 AND sub = 3) OVER () "Section10SubSection3Count", count(*) FILTER (WHERE sec = 10 AND sub = 4) OVER () "Section10SubSection4Count", count(*) FILTER (WHERE sec = 10 AND sub = 5) OVER () "Section10SubSection5Count", count(*) FILTER (WHERE sec = 10 AND sub = 6) OVER () "Section10SubSection6Count", count(*) FILTER (WHERE sec = 10 AND sub = 7) OVER () "Section10SubSection7Count", count(*) FILTER (WHERE sec = 10 AND sub = 8) OVER () "Section10SubSection8Count", count(*) FILTER (WHERE sec = 10 AND sub = 9) OVER () "Section10SubSection9Count", count(*) FILTER (WHERE sec = 10 AND sub = 10) OVER () "Section10SubSection10Count", count(*) FILTER (WHERE sec = 10 AND sub = 11) OVER () "Section10SubSection11Count", count(*) FILTER (WHERE sec = 10 AND sub = 12) OVER () "Section10SubSection12Count",
+               dense_rank() OVER (ORDER BY sec) sc, row_number() OVER (PARTITION BY sec, sub ORDER BY l.dt, l."ChildID") ssc
+        FROM lines l WHERE "criDetailReport" = 1)
+    SELECT s.*, 'Section ' || det.sec || '. ' || det.secn, det.sec, det.sc, det.sub, det.subn, det.ssc, det.dt::timestamp, 1,
+           c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProviderID", p."ProviderName", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName",
+           det.c6, det.c7, det.c8, det.c10, det."Section7SubSection1Count", det."Section7SubSection2Count", det."Section7SubSection3Count", det."Section10SubSection1Count", det."Section10SubSection2Count", det."Section10SubSection3Count", det."Section10SubSection4Count", det."Section10SubSection5Count", det."Section10SubSection6Count", det."Section10SubSection7Count", det."Section10SubSection8Count", det."Section10SubSection9Count", det."Section10SubSection10Count", det."Section10SubSection11Count", det."Section10SubSection12Count"
+    FROM s
+    LEFT JOIN det ON true
+    LEFT JOIN "tblChild" c ON c."ChildID" = det."ChildID"
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = det."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = det."FamilyID"
+    ORDER BY det.sec, det.sub, det.dt, c."LastName"
 $$;

@@ -1,0 +1,164 @@
+Imports System.IO
+Imports System.Text
+Imports CAREData
+
+''' <summary>
+''' Report jobs J121–J150 over HTTP on the started site: each test posts a report's criteria form and reads its own rows
+''' (ReportsAData.sql and ReportsBData.sql under a unique tag) back from the file that comes back (the PDF stand-in writes
+''' each text as "(text) Tj"); then the calculations that the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsBTests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "b" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Fam, Kid, Prov As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        For Each dataFile In {"ReportsAData.sql", "ReportsBData.sql"}
+            Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", dataFile)).Replace("__T__", T))
+        Next
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+        Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens the form, then posts it ("A=1&amp;B=2", with {T}, {Fam}, {Kid}, {Prov} filled in); the file's text.</summary>
+    Private Function Report(path As String, form As String) As String
+        Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, Fill(form)))
+    End Function
+
+    Private Function Fill(s As String) As String
+        Return s.Replace("{T}", T).Replace("{Fam}", Fam.ToString()).Replace("{Kid}", Kid.ToString()).Replace("{Prov}", Prov.ToString())
+    End Function
+
+    Private Sub AssertPdf(file As String, texts As String)
+        Assert.Contains("%PDF", file)
+        For Each s In Fill(texts).Split("|"c)
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("CertificateStatusReport/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026", "Mailed {T}|Kid{T}, Kim|Provider {T}")>
+    <InlineData("FamilyCorrespondenceReport/DisplayReport", "FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|Called about {T}|Call {T}")>
+    <InlineData("EnhancedReferralListingReport/DisplayReport", "Month=2&Year=2026", "Fam{T}|C{T}")>
+    <InlineData("ChildAgingReport/DisplayReport", "DivisionID=1&ChildAge=4&StartDate=1/1/2026&StopDate=12/31/2026&FamilyTerminationStatus=2&ChildTerminationStatus=2", "Kim Kid{T}|3/1/2022|Program {T}")>
+    <InlineData("ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&AbsenceNumberFrom=1&AbsenceNumberTo=1&TerminationStatus=2", "Kim Kid{T}|Ill {T}|Sam Spec{T}")>
+    <InlineData("EveningWeekendSchedulesReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1", "Kid{T}, Kim|Provider {T}|Evening|31.5000")>
+    <InlineData("ComplianceReport/DisplayReport", "DivisionID=1&SpecialistID=0&ComplianceType=1&ComplianceTaskID=0&CompletedStatus=2&SortBy=1", "Pat Fam{T}|Recertify {T}|Memo {T}")>
+    <InlineData("ConsentForEmergencyMedicalTreatmentReport/DisplayReport", "DivisionID=1&AgencyOwnedCenter=0&FamilyID={Fam}&ScheduleDateFrom=1/1/2026&ScheduleDateTo=12/31/2026", "Provider {T}|Kim Kid{T}")>
+    <InlineData("ChildEmergencyContactReport/DisplayReport", "ChildID={Kid}", "Kim Kid{T}|Grandma {T}|Dr {T}")>
+    <InlineData("ChildEmergencyContactReport/DisplayReport_Info", "ChildID={Kid}&OtherReason=x&Time=10", "Kid{T}|Grandma {T}|Dr {T}")>
+    <InlineData("FamilyFeeHistoryReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&Void=false&DataSource=false", "Fee {T}|Receipt {T}|-40.0000|110.0000")>
+    <InlineData("FamilyFeeActivityStatementReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&LimitToProgram=false&StartDate=2/1/2026&StopDate=2/28/2026", "Balance forward|Receipt {T}|150.0000|40.0000|110.0000")>
+    <InlineData("FamilyFeeAdjustmentReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=3/31/2026&Variable=2", "Kid{T}, Kim|Full {T}|Part {T}|95.2500|-54.7500")>
+    <InlineData("FamilyFeeAdjustmentReport/PrintExceptionReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=3/31/2026&Variable=2", "Fam{T}, Pat|Kid{T}, Kim")>
+    <InlineData("FamilyFeeDuplicateReport/DisplayFamilyFeeDuplicateReport", "DivisionID=1&FamilyID={Fam}&PreviouslyBilled=2", "Billed|Entry|1/15/2026|Kim Kid{T}")>
+    <InlineData("EnrollmentActivityReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&StartDate=1/1/2026&StopDate=3/31/2026", "Provider {T}|Program {T}")>
+    <InlineData("FamilyCountReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SingleParent=2&ActiveFamily=2&NeedStatus=0&GroupBy=1&ReportFormat=2&ScheduleDateFrom=1/1/2026&ScheduleDateTo=12/31/2026", "Town{T}|Provider {T}|Kid{T}, Kim|Program {T}")>
+    <InlineData("FamilyContactStatusReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&GroupBy=1&ReferralDateFrom=1/1/2026&ReferralDateTo=12/31/2026", "Pat Fam{T}|Sam Spec{T}|9")>
+    <InlineData("FamilyContactStatusReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&GroupBy=1&ReferralDateFrom=1/1/2026&ReferralDateTo=12/31/2026&Summary=true", "Sam Spec{T}|Total Referrals|1")>
+    <InlineData("CheckRegisterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1&PrintDetail=true", "Payee {T}|Kim Kid{T}|1234.5600")>
+    <InlineData("CD9608BReport/DetailReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026", "Kim Kid{T}|Transferred|Estimated savings")>
+    <InlineData("CD9608Report/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026&ExceptionalNeeds=2&ReportFormat=4&Language=0&NumberOfCopies=1", "Pat Fam{T}|2 Oak St")>
+    <InlineData("ChildCareServiceAgreementReport/DisplayReport", "", "Template Only|Child Care Agency")>
+    <InlineData("ContractingDataFormReport/DisplayReport", "ChildIDList={Kid}&ProviderID=0&CalledFrom=1&Blank=false", "Fam{T}, Pat|Town{T}")>
+    <InlineData("CDD801BReport/DisplayReport", "FamilyID={Fam}&Month=2&Year=2026&UseCDD801AHeader=false&PopulateProviderPaymentData=true", "Kid{T}|Kim|160.00|1234.5600|P{T}")>
+    <InlineData("DailyMealCountReport/DisplayReport", "DivisionID=1&AgencyOwnedCenter=0&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/6/2026", "Provider {T}|Room {T}|Kid{T}, Kim")>
+    Public Sub J121_J150_ReportsPrintTheirRows(path As String, form As String, texts As String)
+        AssertPdf(Report("/Reports/" & path, form), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J121_CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
+        Dim header = Report("/Reports/CD9608BReport/SaveHeader/1", "VendorNumber=V{T}&AgencyContact=Ann&TelephoneNumber=555-0199")
+        Assert.Contains("value=""V" & T & """", header)
+        AssertPdf(Report("/Reports/CD9608BReport/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026"), "V{T}|555-0199")
+    End Sub
+
+    <Fact>
+    Public Sub J127_J139_ExportsHoldTheRows()
+        Assert.Contains(",PAYEE " & T.ToUpper() & ",1234.5600,", Report("/Reports/CheckRegisterReport/Export", "DivisionID=1&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1"))
+        Assert.Contains(",Kid" & T & ",Kim,03/01/2022,", Report("/Reports/DemographicDataExportReport/Export",
+                        Fill("DivisionID=1&ProviderID={Prov}&ScheduleEffectiveDateFrom=1/1/2026&ScheduleEffectiveDateTo=12/31/2026&isExcelExport=1")))
+    End Sub
+
+    <Fact>
+    Public Sub J128_J134_AbsencesAndTheirDateChecks()
+        ' The child attends 2 and 3 February and nothing after, so 4–13 February are eight scheduled days absent in a row.
+        Dim criteria = "DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount="
+        AssertPdf(Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "8"), "Kid{T}, Kim|2/4/2026|2/13/2026|Ill {T}")
+        Assert.DoesNotContain("Kid" & T, Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "9"))
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=1/1/2026"))
+        Assert.Contains("You must enter a start date.", Report("/Reports/DailyMealCountReport/DisplayReport", "DivisionID=1&StopDate=2/6/2026"))
+    End Sub
+
+    <Fact>
+    Public Sub AbsenceDaysAreCountedWithinTheDates()
+        ' One recorded absence day, 4 February: inside the dates it counts once; the number range filters on the count.
+        Dim count = "SELECT ""Absences"" FROM ""srptChildAbsence""(0, NULL, 0, {0}, NULL, 0, '2026-02-01', '2026-02-28') WHERE ""ChildID"" = " & Kid
+        Assert.Equal(1L, Sql(String.Format(count, "NULL")))
+        Assert.Null(Sql(String.Format(count, "2")))
+    End Sub
+
+    <Fact>
+    Public Sub EnrollmentCountsBeginningEntriesAndLefts()
+        Sql("UPDATE ""tblSchedule"" SET ""StopDate"" = '2026-02-15' WHERE ""ChildID"" = " & Kid)
+        Dim row = "SELECT ""{0}"" FROM ""srptEnrollmentActivity""(0, '{1}', '{2}', 0, 0, " & Prov & ")"
+        ' Started 1 January: an entry in January, enrolled at the start of February and leaving in it.
+        Assert.Equal(1L, Sql(String.Format(row, "Entries", "2026-01-01", "2026-01-31")))
+        Assert.Equal(0L, Sql(String.Format(row, "BeginningEnrollment", "2026-01-01", "2026-01-31")))
+        Assert.Equal(1L, Sql(String.Format(row, "BeginningEnrollment", "2026-02-01", "2026-02-28")))
+        Assert.Equal(1L, Sql(String.Format(row, "Lefts", "2026-02-01", "2026-02-28")))
+        Assert.Equal(1L, Sql(String.Format(row, "TotalServed", "2026-02-01", "2026-02-28")))
+    End Sub
+
+    <Fact>
+    Public Sub ActivityStatementCarriesThePriorBalanceForward()
+        ' The January fee (150) is before the dates; the February receipt (-40) is in them.
+        Dim line = "SELECT ""Balance"" FROM ""srptFamilyFeeActivityStatement""(0, '2026-02-01', '2026-02-28', NULL, " & Fam & ") WHERE ""Description"" = '{0}'"
+        Assert.Equal(150D, CDec(Sql(String.Format(line, "Balance forward"))))
+        Assert.Equal(-40D, CDec(Sql(String.Format(line, "Receipt " & T))))
+    End Sub
+
+    <Fact>
+    Public Sub CD9608SummaryCountsTransfersAndSavings()
+        Sql("UPDATE ""tblChild"" SET ""CD9608OnFile"" = true, ""CD9608Transfer"" = 1, ""CD9608EstimatedMonthlySavings"" = 321.5 WHERE ""ChildID"" = " & Kid)
+        ' The family alone in a division of its own: served 1, transferred 1, remaining 0, the transfer's savings.
+        Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
+                           "SELECT max(""DivisionID"") + 1, 'D', 'Division " & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & " WHERE ""FamilyID"" = " & Fam)
+        Dim summary = "SELECT ""{0}"" FROM ""srptCD9608""(" & division & ", 0, '2026-01-01', '2026-12-31', 2, 1)"
+        Assert.Equal(1L, Sql(String.Format(summary, "IIA")))
+        Assert.Equal(1L, Sql(String.Format(summary, "IIC")))
+        Assert.Equal(0L, Sql(String.Format(summary, "IID")))
+        Assert.Equal(321.5D, CDec(Sql(String.Format(summary, "TotalEstimatedSavings"))))
+    End Sub
+
+    <Fact>
+    Public Sub FamilyCountCountsDistinctChildrenFamiliesAndProviders()
+        ' A second schedule of the same child at another classroom of the provider still counts one child and one family.
+        Sql("INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""StartDate"", ""StopDate"", ""PrimaryProvider"", ""IncludeInProjection"", " &
+            """IncludeInFamilyFee"", ""PayFamily"", ""Related"", ""SiblingDiscount"", ""PayActual"", ""PayEnrolled"", ""Premium"", ""SpecialNeedsRMRMultiplier"", " &
+            """UseCurrentDate"", ""EntryDate"", ""AgeGroupID"") SELECT max(""ScheduleID"") + 1, " & Kid & ", " & Prov & ", '2026-06-01', '2026-12-31', false, false, " &
+            "false, false, false, false, false, false, false, false, false, now(), 0 FROM ""tblSchedule""")
+        Dim total = "SELECT ""{0}"" FROM ""srptFamilyCount""(0, 0, 0, 0, NULL, NULL, NULL, NULL, NULL, NULL, 2, 2, 0, '2026-01-01', '2026-12-31', 1, 2, " & Prov & ") LIMIT 1"
+        Assert.Equal(1L, Sql(String.Format(total, "ChildCountTotal")))
+        Assert.Equal(1L, Sql(String.Format(total, "FamilyCountTotal")))
+        Assert.Equal(1L, Sql(String.Format(total, "ProviderCountTotal")))
+    End Sub
+End Class
