@@ -1,7 +1,9 @@
 -- Rows for the report tests of ReportsBTests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
 -- certificate status on the schedule, a family note, an enhanced referral, an evening schedule line, an emergency
--- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, and the
--- agency's CDD-801A income limit option if it has none.
+-- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, a saved
+-- certificate of the schedule, and the
+-- agency's options that the CDD-801A and certificate reports read, where it has none (standard certificate layout,
+-- no barcode, no RMR or co-payment memo).
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -15,6 +17,7 @@ DECLARE
     fc int := (SELECT coalesce(max("FamilyComplianceID"), 0) + 1 FROM "tblFamilyCompliance");
     ct int := (SELECT coalesce(max("CareTimeID"), 0) + 1 FROM "tlkpCareTime");
     chk int := (SELECT coalesce(max("CheckID"), 0) + 1 FROM "tblCheck");
+    cert int := (SELECT coalesce(max("CertificateID"), 0) + 1 FROM "tcertCertificate");
     nt int := (SELECT coalesce(max("FamilyNoteTypeID"), 0) + 1 FROM "tlkpFamilyNoteType");
 BEGIN
     INSERT INTO "tlkpCertificateStatus" ("CertificateStatusID", "CertificateStatus", "CertificateStatusCode") VALUES (cst, 'Mailed __T__', 'M');
@@ -47,6 +50,15 @@ BEGIN
     INSERT INTO "tblCheck" ("CheckID", "CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
     VALUES (chk, 70000 + chk, 0, '2026-03-06', '2026-03-06', false, false, true);
     UPDATE "tblAPLedger" SET "CheckID" = chk WHERE "ProviderID" = prov;
+    INSERT INTO "tcertCertificate" ("CertificateID", "CreationDate", "EffectiveDate", "RequireActiveSchedule", "Type", "PrintAddress", "IncludeAllChildren")
+    VALUES (cert, '2026-02-20', '2026-03-01', false, 2, 1, false);
+    INSERT INTO "tcertSchedule" ("CertificateScheduleID", "CertificateID", "ScheduleID", "ChildID", "ProviderID", "DateEntered", "PrimaryProvider",
+        "IncludeInProjection", "PayFamily", "Related", "SiblingDiscount", "PayActual", "PayEnrolled", "Premium", "SpecialNeedsRMRMultiplier")
+    VALUES ((SELECT coalesce(max("CertificateScheduleID"), 0) + 1 FROM "tcertSchedule"), cert, sch, kid, prov, now(), true, true, false, false, false,
+        false, false, false, false);
     INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
-    SELECT (SELECT coalesce(max("OptionID"), 0) + 1 FROM "tlkpOption"), '801ASMI', '85' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = '801ASMI');
+    SELECT (SELECT coalesce(max("OptionID"), 0) FROM "tlkpOption") + row_number() OVER (), o.n, o.v
+    FROM (VALUES ('801ASMI', '85'), ('CertificateFormat', '1'), ('ProviderNOAFormat', '0'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
+                 ('CertificateBarcode', 'False'), ('ReportTitle', '0'), ('CertificateHideScheduleStop', 'False')) o(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" x WHERE x."OptionName" = o.n);
 END $$;

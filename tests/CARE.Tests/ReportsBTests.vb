@@ -79,6 +79,10 @@ Public Class ReportsBTests
     <InlineData("ContractingDataFormReport/DisplayReport", "ChildIDList={Kid}&ProviderID=0&CalledFrom=1&Blank=false", "Fam{T}, Pat|Town{T}")>
     <InlineData("CDD801BReport/DisplayReport", "FamilyID={Fam}&Month=2&Year=2026&UseCDD801AHeader=false&PopulateProviderPaymentData=true", "Kid{T}|Kim|160.00|1234.5600|P{T}")>
     <InlineData("DailyMealCountReport/DisplayReport", "DivisionID=1&AgencyOwnedCenter=0&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/6/2026", "Provider {T}|Room {T}|Kid{T}, Kim")>
+    <InlineData("CDD801AReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&Month=2&Year=2026&DataSource=1&ExcludePrivateFamilies=false", "Inc > 85%|Kid{T}|P{T}|160.00")>
+    <InlineData("ChildAndAdultCareFoodProgramReport/DisplayDetailReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ClaimingMethod=1", "Kid{T}, Kim \({Kid}\)|Lunch Base|2/3/2026")>
+    <InlineData("EnrollmentAttendanceRegisterReport/DisplayReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ShowTotalPaymentsByDivision=true&ShowCriteria=true", "Provider {T}|Room {T}|February 2026")>
+    <InlineData("CW115Report/DisplayDetailReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&DataSource=1&ReportVersion=3&InitialRevised=1&DetailCheck1=true&DetailCheck9=true", "Families: WelfareWork|Fam{T}, Pat|Expenditures: WelfareWork|1234.5600")>
     Public Sub J121_J150_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -88,6 +92,18 @@ Public Class ReportsBTests
         Dim header = Report("/Reports/CD9608BReport/SaveHeader/1", "VendorNumber=V{T}&AgencyContact=Ann&TelephoneNumber=555-0199")
         Assert.Contains("value=""V" & T & """", header)
         AssertPdf(Report("/Reports/CD9608BReport/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026"), "V{T}|555-0199")
+    End Sub
+
+    <Fact>
+    Public Sub J125_FamilyCertificatesInBothLayoutsAndTheSignature()
+        For Each layout In {"1", "2"}
+            AssertPdf(Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=" & layout),
+                      "Kim Kid{T}|Pat Fam{T}|Payee {T}|P{T}|31.5000")
+        Next
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Assert.Contains("""Success""", Report("/Reports/CertificateReport/SaveSignature", "ReportID=" & certificate & "&Signature=iVBORw0KGgo" & T))
+        Assert.Equal("iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tcertCertificateImage"" WHERE ""CertificateID"" = " & certificate))
+        Assert.Contains("You must enter an effective date.", Report("/Reports/CertificateReport/PrintFamilyCertificate", "DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1"))
     End Sub
 
     <Fact>

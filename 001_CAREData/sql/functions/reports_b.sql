@@ -1531,3 +1531,144 @@ LANGUAGE sql STABLE AS $$
     FROM "srptCW115_201507_DetailListing"("criStart", "criStop", "criDivisionID", "criDataSource", "criCurrentPeriodFrom", "criCurrentPeriodTo",
                                           "criPriorPeriodFrom", "criPriorPeriodTo", "criTwoParent", "criBoxes")
 $$;
+
+-- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
+-- (division, family, provider, child: 0 or none for all; a certificate's own schedules, tcertSchedule, with criCertificateID),
+-- with the child, the family (its print address), the provider as payee, the specialist, the agency heading and the
+-- certificate's signature. Weekend lines are Saturday and Sunday, the others Monday to Friday; a variable line prints
+-- its weekly hours as VarHours.
+CREATE OR REPLACE FUNCTION "rptbCertificateLines"(eff timestamp, div double precision, fam double precision, prov double precision,
+    kid double precision, cert double precision)
+RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
+               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
+               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
+               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
+               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
+               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
+               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
+               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
+               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
+               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
+               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ScheduleDetailID", s."ScheduleID", 'Regular Schedule', d."RateBookDetailID" IS NOT NULL, d."Variable", rt."RateType", d."StartTime", d."StopTime",
+           d."Hours", d."WeeklyHours", coalesce(s."WeeklyHoursRegular", d."WeeklyHours"), CASE WHEN d."Variable" THEN coalesce(d."WeeklyHours", 0)::text ELSE '' END,
+           d."FullTimeRate", d."PartTimeRate", d."FullTimeCoPay", d."PartTimeCoPay", p."ProgramCode", p."ProgramName",
+           d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", d."Weekend", d."Evening", d."Weekend",
+           EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = c."ChildID"), false, false,
+           d."Breakfast", d."Lunch", d."Snack", d."Dinner", s."StartDate", s."StopDate", s."Memo", s."PayFamily", s."SiblingDiscount", false,
+           coalesce(d."FullTimeCoPay", 0) <> 0 OR coalesce(d."PartTimeCoPay", 0) <> 0, s."PayEnrolled", s."PayActual",
+           NULL::numeric, NULL::timestamp, NULL::numeric, NULL::numeric, h."FamilyFeeType",
+           c."ChildID", c."FirstName", c."LastName", c."BirthDate", f."FamilyID", f."FamilyID",
+           f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryLastName",
+           concat_ws(' ', coalesce(f."MailAddress1", f."Address1"), coalesce(f."MailAddress2", f."Address2")), coalesce(f."MailAddress1", f."Address1"),
+           coalesce(f."MailCity", f."City") || ', ' || coalesce(f."MailState", f."State") || ' ' || coalesce(f."MailZipCode", f."ZipCode"),
+           pr."ProviderID", coalesce(pr."PayeeName", pr."ProviderName"), 'Provider', 'Proveedor', ty."ProviderType", pr."ProviderTypeID",
+           pr."Address1", pr."Address2", pr."City", pr."State", pr."ZipCode", sp."FirstName" || ' ' || sp."LastName", sp."LastName", sp."FirstName",
+           a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Extension",
+           (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = cert AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1),
+           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text
+    FROM "tblSchedule" s
+    JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = pr."ProviderTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", eff) h ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    WHERE (coalesce(cert, 0) = 0 OR s."ScheduleID" IN (SELECT x."ScheduleID" FROM "tcertSchedule" x WHERE x."CertificateID" = cert))
+      AND (coalesce(cert, 0) <> 0 OR eff IS NULL OR (s."StartDate" <= eff AND coalesce(s."StopDate", eff) >= eff))
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid)
+$$;
+
+-- The family certificates (all children of a family together, or one a child and provider). SortOption 1 by
+-- specialist, 2 by program, 3 by parent; else by provider (location) then child.
+CREATE OR REPLACE FUNCTION "srptCertificate_Family"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
+    "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
+               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
+               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
+               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
+               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
+               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
+               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
+               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
+               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
+               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
+               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
+    ORDER BY CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
+             x."ParentLastName", x."FamilyID", x."ProviderID", x."LastName", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
+$$;
+
+-- A certificate's own lines (PrintCertificate).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
+               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
+               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
+               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
+               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
+               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
+               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
+               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
+               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
+               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
+               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
+$$;
+
+-- A certificate's schedule lines of a payment type (the rates of each), its co-payments and its fixed fees (the lines
+-- marked fixed fee, on the schedule's start date, paid by the agency).
+CREATE OR REPLACE FUNCTION "srptCertificate_Schedule"("criCertificateID" double precision DEFAULT 0, "criPaymentTypeCode" text DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "DayID" integer, "DayOfWeek" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric,
+               "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "Variable" boolean, "PayActualEnrolled" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ScheduleID", g, to_char(date '2023-01-01' + g - 1, 'FMDay'), x."StartTime", x."StopTime", x."Hours", x."RateType", x."FullTimeRate",
+           x."PartTimeRate", x."Variable", CASE WHEN x."PayActual" THEN 'Actual' WHEN x."PayEnrolled" THEN 'Enrolled' END
+    FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    CROSS JOIN generate_series(1, 7) g
+    WHERE ("criPaymentTypeCode" IS NULL OR pt."PaymentTypeCode" = "criPaymentTypeCode") AND (g IN (1, 7)) = x."Weekend"
+    ORDER BY x."ScheduleID", g
+$$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_CoPay"("criCertificateID" double precision DEFAULT 0, "criPaymentTypeCode" text DEFAULT NULL)
+RETURNS TABLE ("PaymentRateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."RateType", x."FullTimeRate", x."PartTimeRate", x."FullTimeCoPay", x."PartTimeCoPay"
+    FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    WHERE "criPaymentTypeCode" IS NULL OR pt."PaymentTypeCode" = "criPaymentTypeCode"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_FixedFees"("criCertificateID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FeeAmount" numeric, "FeeDate" timestamp, "PaidByParent" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT x."FullTimeRate", x."StartDate", false FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    WHERE d."FixedFee" AND ("criEffectiveDate" IS NULL OR x."StopDate" IS NULL OR x."StopDate" >= "criEffectiveDate")
+$$;

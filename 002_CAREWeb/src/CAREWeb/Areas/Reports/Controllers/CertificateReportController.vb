@@ -236,6 +236,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             End Select
 
+            CriteriaData = form
+            Parameters = parameterList.ToArray
             Return Preview(False, 0, False)
         End Function
 
