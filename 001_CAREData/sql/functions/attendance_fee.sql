@@ -357,6 +357,19 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 3, 4
 $$;
 
+-- Every family-level rights check reaches this (SecurityValidator.CheckUserDataRestrictionRights), the attendance and
+-- fee screens' included: the user's rights on a family as restricted by the providers its children are scheduled
+-- with. One row always; each right is 0 when a provider-security row of the user for one of those providers withholds
+-- it, 1 when such rows grant it, NULL when the user has no such rows.
+CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
+    FROM "tlnkProviderSecurity" ps
+    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN (
+        SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
+$$;
+
 -- Attendance sheets (tblTimeSheet): the programs and providers of a child's schedules over the days; with no child,
 -- every active program (and no provider).
 CREATE OR REPLACE FUNCTION "NewTimeSheet_Program"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
