@@ -85,4 +85,112 @@ Public Class FamilyScreenTests
             End Using
         End Using
     End Function
+
+    ''' <summary>A family sub-screen of the generic kind: a row added through its Create form shows on the family's tab,
+    ''' its Update changes it and its Delete removes it.</summary>
+    <Theory>
+    <InlineData("StatusEntry", "/CaseManagement/Family/{0}/StatusEntry/", "StatusMemo", "StatusID|1|StatusStartDate|01/01/2026")>
+    <InlineData("CaseNumber", "/CaseManagement/FamilyCaseNumber/", "CaseNumber", "StartDate|01/01/2026")>
+    <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
+    <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
+    <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
+    Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
+        Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Sub" & TestData.UniqueText())
+        Dim screen = String.Format(path, id)
+        Dim marker = "m" & TestData.UniqueText()
+        Dim form = {"FamilyID", id.ToString(), markerField, marker}.Concat(fields.Split("|"c)).ToArray()
+        Site.Post(screen & "Create?parentId=" & id, form)
+
+        Dim tabPage = Site.GetPage("/CaseManagement/Family/" & tab & "/" & id)
+        Assert.Contains(marker, tabPage)
+        Dim rowID = Regex.Match(tabPage, "/Edit(?:/|\?id=)(\d+)").Groups(1).Value
+        Assert.NotEqual("", rowID)
+
+        form(3) = "b" & marker
+        Site.Post(screen & "Update/" & rowID & "?parentId=" & id, form)
+        Assert.Contains("b" & marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
+
+        Site.Post(screen & "Delete/" & rowID & "?parentId=" & id)
+        Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
+    End Sub
+
+    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, and its
+    ''' reason-for-action form (ZENROVEX approval) shown and saved.</summary>
+    <Fact>
+    Public Sub NoticeIsCreatedCopiedAndItsActionFormSaved()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Assert.Contains("name=""NOAText""", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
+        Dim text = "Notice " & TestData.UniqueText()
+        Dim shown = Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", text, "FamilyNOATypeID", "5")
+        Assert.Contains(text, shown)
+        Dim noaID = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+
+        Dim copied = Site.GetPage("/CaseManagement/FamilyNOA/CopyNOA/" & noaID)
+        Dim copyID = CInt(Regex.Match(copied, """newNOAID"":(\d+)").Groups(1).Value)
+        Assert.NotEqual(noaID, copyID)
+        Dim tab = Site.GetPage("/CaseManagement/Family/NOA/" & id)
+        Assert.Equal(2, Regex.Matches(tab, Regex.Escape(text)).Count)
+
+        Dim form = Site.GetPage("/CaseManagement/FamilyNOA/DisplayActionForm?selectedNOATypeID=0&selectedAction=InitialApproval&DALLAFENFormatID=0&ZENROVEXFormatID=10&parentID=" & id & "&familyNOAID=" & copyID & "&EffectiveDate=03/15/2026")
+        Assert.Contains("name=""ApplicationDate""", form)
+        Dim viewURL = Regex.Match(form, "name=""ViewURL"" value=""([^""]+)""").Groups(1).Value
+        Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
+                  "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
+        Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
+    End Sub
+
+    ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
+    ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
+    <Fact>
+    Public Sub NoticeDatesFollowTheirDayOptions()
+        For Each opt In {"DaysPastNOAAppealDate|14", "DaysPastNOAEffectiveDate|19"}
+            Dim parts = opt.Split("|"c)
+            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = '" & parts(0) & "'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('" & parts(0) & "', '" & parts(1) & "')")
+        Next
+        Assert.Contains("""newAppealDate"":""3/15/2026", Site.GetPage("/CaseManagement/FamilyNOA/RecalculateAppealDate?NOADate=03/01/2026"))
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Assert.Contains("name=""EffectiveDate"" type=""text"" value=""" & Date.Today.AddDays(19).ToString("M/d/yyyy") & """", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
+    End Sub
+
+    ''' <summary>A payment plan built in the queue over an open invoice and posted: the invoice's balance moves into the
+    ''' plan's monthly payments, and the plan shows on the family's payment plan tab.</summary>
+    <Fact>
+    Public Sub PaymentPlanIsQueuedAndPosted()
+        Dim id = AddFamily("Plan" & TestData.UniqueText())
+        Dim invoice = CInt(Sql("SELECT ""spGetNextID""('InvoiceID')"))
+        Sql("INSERT INTO ""tblARLedger"" (""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"")
+             VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 0, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 0, 1, false)")
+        Assert.Contains(">" & invoice & "<", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/Add?parentId=" & id))
+
+        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
+                  "EffectiveDate", "03/01/2026", "Description", "Test plan", "TotalAmount", "$100.00", "NumberOfPayments", "3", "InvoiceIDs", invoice.ToString())
+        Dim queueID = CInt(Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
+        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID)
+
+        Assert.Equal(0D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""InvoiceID"" = " & invoice)))
+        Assert.Equal("33.3300,33.3300,33.3400", CStr(Sql("SELECT string_agg(""Total""::text, ',' ORDER BY ""InvoiceDate"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND ""Total"" > 0 AND ""InvoiceID"" <> " & invoice)))
+        Dim tab = Site.GetPage("/CaseManagement/Family/PaymentPlan/" & id)
+        Assert.Contains("Test plan", tab)
+        Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
+    End Sub
+
+    ''' <summary>Certification and eligibility dates: a certification that stops before it starts is refused, and so is
+    ''' an eligibility the family already holds; valid ones are saved.</summary>
+    <Fact>
+    Public Sub CertificationAndEligibilityDatesAreChecked()
+        Dim id = AddFamily("Cert" & TestData.UniqueText())
+        Dim refused = Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1", "CertStartDate", "05/01/2026", "CertStopDate", "04/01/2026")
+        Assert.Contains("Certification stop date must be on or after certification start date.", refused)
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1", "CertStartDate", "01/01/2026", "CertStopDate", "12/31/2026")
+        Assert.Contains("value=""12/31/2026""", Site.GetPage("/CaseManagement/Family/CaseInformation/" & id))
+
+        Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Test eligibility', 'TE') RETURNING ""EligibilityID"""))
+        Dim path = "/CaseManagement/Family/" & id & "/Eligibility/Create"
+        Assert.Contains("Stop date must be on or after start date.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "02/01/2026", "StopDate", "01/01/2026"))
+        Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
+    End Sub
 End Class
