@@ -2,7 +2,8 @@
 -- classroom, a program, a specialist, a family in division 1 with one child scheduled all of 2026, two days of
 -- attendance (8 and 5 hours) and an excused absence in February, provider payments, family invoices and receipts,
 -- an attendance sheet with its status, a bank account, a billing category and an audit entry. Keys come as the
--- program makes them: the spGetNextID counters for provider, family, child and schedule, the identities elsewhere.
+-- program makes them: the spGetNextID counters (and identities) for provider, family, child and schedule, the identities
+-- elsewhere.
 DO $$
 DECLARE
     prov int := "spGetNextID"('ProviderID');
@@ -11,6 +12,16 @@ DECLARE
     sch int := "spGetNextID"('ScheduleID');
     prog int; cls int; spec int; att int; att2 int; abt int; tt int; tt2 int; pm int; pt int; ar int; ts int; tss int;
 BEGIN
+    -- Provider, family, child and schedule keys come from counters, identities and the highest key alike (the screens
+    -- and the other tests use all three): each key is past all of them, and the counters and identities go on past it.
+    prov := greatest(prov, nextval(pg_get_serial_sequence('"tblProvider"', 'ProviderID')), (SELECT max("ProviderID") + 1 FROM "tblProvider"));
+    fam := greatest(fam, (SELECT max("FamilyID") + 1 FROM "tblFamily"));
+    kid := greatest(kid, nextval(pg_get_serial_sequence('"tblChild"', 'ChildID')), (SELECT max("ChildID") + 1 FROM "tblChild"));
+    sch := greatest(sch, nextval(pg_get_serial_sequence('"tblSchedule"', 'ScheduleID')), (SELECT max("ScheduleID") + 1 FROM "tblSchedule"));
+    PERFORM setval(pg_get_serial_sequence('"tblProvider"', 'ProviderID'), prov), setval(pg_get_serial_sequence('"tblChild"', 'ChildID'), kid),
+            setval(pg_get_serial_sequence('"tblSchedule"', 'ScheduleID'), sch);
+    UPDATE "tsysNextID" SET "LastID" = greatest("LastID", CASE "Name" WHEN 'ProviderID' THEN prov WHEN 'FamilyID' THEN fam WHEN 'ChildID' THEN kid ELSE sch END)
+    WHERE "Name" IN ('ProviderID', 'FamilyID', 'ChildID', 'ScheduleID');
     INSERT INTO "tblProgram" ("ProgramName", "ProgramCode", "Inactive", "RMRDescriptionID", "UseProviderRMR")
     VALUES ('Program __T__', 'P__T__', false, 0, false) RETURNING "ProgramID" INTO prog;
     INSERT INTO "tblProvider" ("ProviderID", "ProviderName", "PayeeName", "TaxID", "ProviderAPID", "Address1", "City", "State", "ZipCode",
