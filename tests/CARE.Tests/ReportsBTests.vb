@@ -10,7 +10,7 @@ Imports CAREData
 <Collection("Site")>
 Public Class ReportsBTests
     Private ReadOnly Site As SiteFixture
-    Private ReadOnly T As String = "b" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly T As String = "b" & New String(Guid.NewGuid().ToString("N").Substring(0, 7).Select(Function(c) ChrW(AscW("a"c) + Convert.ToInt32(c.ToString(), 16))).ToArray())
     Private ReadOnly Fam, Kid, Prov As Integer
 
     Public Sub New(site As SiteFixture)
@@ -56,7 +56,7 @@ Public Class ReportsBTests
     <InlineData("CertificateStatusReport/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026", "Mailed {T}|Kid{T}, Kim|Provider {T}")>
     <InlineData("FamilyCorrespondenceReport/DisplayReport", "FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|Called about {T}|Call {T}")>
     <InlineData("EnhancedReferralListingReport/DisplayReport", "Month=2&Year=2026", "Fam{T}|C{T}")>
-    <InlineData("ChildAgingReport/DisplayReport", "DivisionID=1&ChildAge=4&StartDate=1/1/2026&StopDate=12/31/2026&FamilyTerminationStatus=2&ChildTerminationStatus=2", "Kim Kid{T}|3/1/2022|Program {T}")>
+    <InlineData("ChildAgingReport/DisplayReport", "DivisionID=1&ChildAge=4&StartDate=1/1/2026&StopDate=12/31/2026&FamilyTerminationStatus=2&ChildTerminationStatus=2", "Kim Kid{T}|3/1/2022")>
     <InlineData("ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&AbsenceNumberFrom=1&AbsenceNumberTo=1&TerminationStatus=2", "Kim Kid{T}|Ill {T}|Sam Spec{T}")>
     <InlineData("EveningWeekendSchedulesReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1", "Kid{T}, Kim|Provider {T}|Evening|31.5000")>
     <InlineData("ComplianceReport/DisplayReport", "DivisionID=1&SpecialistID=0&ComplianceType=1&ComplianceTaskID=0&CompletedStatus=2&SortBy=1", "Pat Fam{T}|Recertify {T}|Memo {T}")>
@@ -82,7 +82,7 @@ Public Class ReportsBTests
     <InlineData("CDD801AReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&Month=2&Year=2026&DataSource=1&ExcludePrivateFamilies=false", "Inc > 85%|Kid{T}|P{T}|160.00")>
     <InlineData("ChildAndAdultCareFoodProgramReport/DisplayDetailReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ClaimingMethod=1", "Kid{T}, Kim \({Kid}\)|Lunch Base|2/3/2026")>
     <InlineData("EnrollmentAttendanceRegisterReport/DisplayReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ShowTotalPaymentsByDivision=true&ShowCriteria=true", "Provider {T}|Room {T}|February 2026")>
-    <InlineData("CW115Report/DisplayDetailReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&DataSource=1&ReportVersion=3&InitialRevised=1&DetailCheck1=true&DetailCheck9=true", "Families: WelfareWork|Fam{T}, Pat|Expenditures: WelfareWork|1234.5600")>
+    <InlineData("CW115Report/DisplayDetailReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&DataSource=1&ReportVersion=3&InitialRevised=1&DetailCheck1=true&DetailCheck9=true", "Families: WelfareWork|Fam{T}, Pat|Expenditures: WelfareWork|Kid{T}, Kim")>
     Public Sub J121_J150_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub

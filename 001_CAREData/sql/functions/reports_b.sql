@@ -1532,6 +1532,27 @@ LANGUAGE sql STABLE AS $$
                                           "criPriorPeriodFrom", "criPriorPeriodTo", "criTwoParent", "criBoxes")
 $$;
 
+-- The columns of a certificate line (rptbCertificateLines and the certificate procedures that return its rows).
+DO $$ BEGIN
+    IF to_regtype('"rptbCertificateLine"') IS NULL THEN
+        CREATE TYPE "rptbCertificateLine" AS ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
+            "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
+            "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
+            "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+            "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
+            "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
+            "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
+            "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
+            "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
+            "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
+            "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
+            "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
+            "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
+            "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
+            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text);
+    END IF;
+END $$;
+
 -- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
 -- (division, family, provider, child: 0 or none for all; a certificate's own schedules, tcertSchedule, with criCertificateID),
 -- with the child, the family (its print address), the provider as payee, the specialist, the agency heading and the
@@ -1539,21 +1560,7 @@ $$;
 -- its weekly hours as VarHours.
 CREATE OR REPLACE FUNCTION "rptbCertificateLines"(eff timestamp, div double precision, fam double precision, prov double precision,
     kid double precision, cert double precision)
-RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
-               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
-               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
-               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
-               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
-               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
-               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
-               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
-               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
-               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
-               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
-               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
-               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
-               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+RETURNS SETOF "rptbCertificateLine"
 LANGUAGE sql STABLE AS $$
     SELECT d."ScheduleDetailID", s."ScheduleID", 'Regular Schedule', d."RateBookDetailID" IS NOT NULL, d."Variable", rt."RateType", d."StartTime", d."StopTime",
            d."Hours", d."WeeklyHours", coalesce(s."WeeklyHoursRegular", d."WeeklyHours"), CASE WHEN d."Variable" THEN coalesce(d."WeeklyHours", 0)::text ELSE '' END,
@@ -1597,21 +1604,7 @@ CREATE OR REPLACE FUNCTION "srptCertificate_Family"("criEffectiveDate" timestamp
     "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
     "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
     "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
-               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
-               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
-               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
-               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
-               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
-               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
-               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
-               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
-               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
-               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
-               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
-               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
-               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+RETURNS SETOF "rptbCertificateLine"
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
     ORDER BY CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
@@ -1620,21 +1613,7 @@ $$;
 
 -- A certificate's own lines (PrintCertificate).
 CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
-               "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
-               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ProgramSort" text,
-               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
-               "Evening" boolean, "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean,
-               "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "StartDate" timestamp, "StopDate" timestamp, "Memo" text,
-               "PaidByParent" boolean, "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean, "PayActual" boolean,
-               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
-               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "FamilyID" integer, "GroupID" integer,
-               "ParentFirstName" text, "ParentLastName" text, "ParentName" text, "ParentLastNameSort" text, "ParentAddress" text,
-               "ParentPrintAddress" text, "ParentPrintCityStateZip" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
-               "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
-               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
-               "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-               "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text)
+RETURNS SETOF "rptbCertificateLine"
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
