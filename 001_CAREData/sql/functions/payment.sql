@@ -50,18 +50,22 @@ $$;
 -- hours): hours for an hourly rate, days for a daily one, a fifth of the days for a weekly one, the month's share of
 -- days for a monthly one. The care time follows the hours a day (tlkpCareTime); the rate is the detail's full or
 -- part time rate, capped at the RMR (RMRCapped). The family's co-payment for the care time is taken off each unit.
--- Other options (family fees) are the family fee part's.
+-- Options 3 to 5 (family fees) are the family fee part's (spCalc_FamilyFee).
 CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
     "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
     "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
-    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" boolean DEFAULT NULL,
+    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
     "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
 LANGUAGE plpgsql AS $$
 DECLARE
     n integer := 0;
 BEGIN
+    IF "criOption" IN (3, 4, 5) THEN
+        RETURN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID", "criProgramID", "criProgramGroupID",
+            "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID", "criPreviouslyBilled");
+    END IF;
     IF coalesce("criOption", 1) <> 1 THEN RETURN 0; END IF;
     DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = "criUserID"
         AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID")
@@ -138,6 +142,71 @@ BEGIN
     SELECT count(*) INTO n FROM ins;
     RETURN n;
 END
+$$;
+
+-- spCalc as the list view (Calculate_Multiple) calls it, with criUseAttendance a number: 0 for the schedule.
+CREATE OR REPLACE FUNCTION "spCalc"("criUseAttendance" integer, "criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criProgramID" => "criProgramID",
+        "criScheduleID" => "criScheduleID", "criProviderID" => "criProviderID", "criProviderAPID" => "criProviderAPID", "criStartDate" => "criStartDate",
+        "criStopDate" => "criStopDate", "criUserID" => "criUserID", "criDivisionID" => "criDivisionID", "criSpecialistID" => "criSpecialistID",
+        "criUseAttendance" => "criUseAttendance" <> 0, "criIncludeAttendance" => "criIncludeAttendance")
+$$;
+
+-- The schedules the list view selects (paying the family or starting nowhere, for its checks).
+CREATE OR REPLACE FUNCTION "ppSchedules"(div integer, d1 timestamp, d2 timestamp, child integer, prov integer, prog integer, spec integer)
+RETURNS SETOF "tblSchedule" LANGUAGE sql STABLE AS $$
+    SELECT s.* FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(child, 0) = 0 OR s."ChildID" = child)
+      AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+      AND (coalesce(prog, 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = s."ScheduleID" AND d."ProgramID" = prog))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = f."FamilyID" AND x."SpecialistID" = spec))
+      AND coalesce(s."StartDate", d1) <= d2 AND coalesce(s."StopDate", d2) >= d1
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_ValidatePayFamily"("criDivisionID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppSchedules"("criDivisionID", "criStartDate", "criStopDate", "criChildID", "criProviderID", "criProgramID", 0) s
+    WHERE s."PayFamily"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_ValidateNullScheduleStartDate"("criDivisionID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "ppSchedules"("criDivisionID", "criStartDate", "criStopDate", "criChildID", "criProviderID", "criProgramID",
+        "criSpecialistID") s WHERE s."StartDate" IS NULL
+$$;
+
+-- The user's calculated payments the list view selects, formatted for the list.
+CREATE OR REPLACE FUNCTION "ProviderPaymentEntry_lstDetail_Multiple"("criDivisionID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criIncludeAttendance" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "FamilyID" integer, "ProgramID" text, "ChildID" integer, "ProviderID" integer, "ScheduleID" integer, "ScheduleDetailID" integer,
+    "StartDate" text, "StopDate" text, "PayWho" text, "PaymentTypeID" integer, "PaymentTypeName" text, "CareTimeID" integer, "CareTimeName" text,
+    "RateTypeID" integer, "RateTypeName" text, "Rate" text, "Total" text, "SortField1" timestamp, "SortField2" timestamp, "SortField3" timestamp,
+    "SortID" integer, "Units" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."ResultID", r."FamilyID", g."ProgramName", r."ChildID", r."ProviderID", r."ScheduleID", r."ScheduleDetailID",
+           to_char(r."StartDate", 'MM/DD/YYYY'), to_char(r."StopDate", 'MM/DD/YYYY'),
+           CASE WHEN coalesce(s."PayFamily", false) THEN 'Family' ELSE 'Provider' END, r."PaymentTypeID", t."PaymentType", r."CareTimeID", ct."CareTime",
+           r."RateTypeID", rt."RateType", to_char(r."Rate", 'FM999999990.00'), to_char(r."Total", 'FM999999990.00'), r."StartDate", r."StopDate", NULL::timestamp,
+           row_number() OVER (ORDER BY r."ProviderID", r."ChildID", r."StartDate")::integer, to_char(r."Units", 'FM999999990.00')
+    FROM "tblTimeSheetResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    LEFT JOIN "tblSchedule" s ON s."ScheduleID" = r."ScheduleID" LEFT JOIN "tblProgram" g ON g."ProgramID" = r."ProgramID"
+    LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = r."PaymentTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = r."CareTimeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = r."RateTypeID"
+    WHERE r."UserID" = "criUserID" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criChildID", 0) = 0 OR r."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR r."ProviderID" = "criProviderID")
+      AND (nullif("criProviderAPID", '') IS NULL OR p."ProviderAPID" = "criProviderAPID") AND (coalesce("criProgramID", 0) = 0 OR r."ProgramID" = "criProgramID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = r."FamilyID" AND x."SpecialistID" = "criSpecialistID"))
+      AND r."StartDate" <= "criStopDate" AND r."StopDate" >= "criStartDate"
+    ORDER BY r."ProviderID", r."ChildID", r."StartDate"
 $$;
 
 -- The child's division for the entry's checks: 1 when the user may act on it.
@@ -294,15 +363,22 @@ LANGUAGE sql STABLE AS $$
         AND a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
 $$;
 
+-- The columns of the attendance listing (TimeSheetEntry_subAttendance_Item).
+DO $$ BEGIN
+    IF to_regtype('"ppAttendanceItem"') IS NULL THEN
+        CREATE TYPE "ppAttendanceItem" AS ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer,
+            "AbsenceType" text, "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp,
+            "Hours" numeric, "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean,
+            "ScheduleID" integer, "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric,
+            "AttendanceID" integer, "Week" integer);
+    END IF;
+END $$;
+
 -- The days of attendance being edited: each day's times (tmpAttendanceHistoryDetail) beside the enrolled ones of the
 -- schedule detail, its absence and its week of the month.
 CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("AttendanceHistoryDetailID" integer, "AttendanceDate" timestamp, "DayOfWeek" text, "AbsenceTypeID" integer, "AbsenceType" text,
-    "EnrolledTimeIn" timestamp, "EnrolledTimeOut" timestamp, "EnrolledHours" numeric, "TimeIn" timestamp, "TimeOut" timestamp, "Hours" numeric,
-    "ProgramID" integer, "ProgramName" text, "ClassroomID" integer, "ClassName" text, "ScheduleDetailMatch" boolean, "ScheduleID" integer,
-    "ScheduleDetailID" integer, "RateTypeID" integer, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "AttendanceID" integer, "Week" integer)
-LANGUAGE sql STABLE AS $$
+RETURNS SETOF "ppAttendanceItem" LANGUAGE sql STABLE AS $$
     SELECT t."AttendanceHistoryDetailID", a."AttendanceDate", trim(to_char(a."AttendanceDate", 'Day')),
            coalesce(ab."AbsenceTypeID", 0)::integer, at."AbsenceType", sd."StartTime", sd."StopTime", sd."Hours", t."TimeIn", t."TimeOut",
            coalesce(t."Hours", a."TotalHours"), t."ProgramID", p."ProgramName", coalesce(t."ClassroomID", a."ClassroomID"), c."ClassName",
@@ -435,6 +511,201 @@ LANGUAGE sql AS $$
     FROM excess e JOIN "tblTimeSheetResult" t ON t."ResultID" = e.first
     WHERE (SELECT count(*) FROM u) >= 0
     RETURNING 1
+$$;
+
+-- One day's attendance being edited (one detail of it, or all when criAttendanceDetailID is 0), as the listing gives it.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Find"("criAttendanceID" integer DEFAULT NULL, "criAttendanceDetailID" integer DEFAULT NULL)
+RETURNS SETOF "ppAttendanceItem" LANGUAGE sql STABLE AS $$
+    SELECT t.* FROM "tblAttendanceHistory" a, "TimeSheetEntry_subAttendance"(a."ChildID", a."ProviderID", a."AttendanceDate", a."AttendanceDate") t
+    WHERE a."AttendanceHistoryID" = "criAttendanceID" AND t."AttendanceID" = "criAttendanceID"
+      AND (coalesce("criAttendanceDetailID", 0) = 0 OR t."AttendanceHistoryDetailID" = "criAttendanceDetailID")
+$$;
+
+-- A time in and out for a day being edited; the day is recorded when it has no attendance yet. The new detail's ID.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Insert"("criAttendanceHistoryDetailID" integer DEFAULT NULL,
+    "criAttendanceDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criTimeIn" timestamp DEFAULT NULL,
+    "criTimeOut" timestamp DEFAULT NULL, "criHours" numeric DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criClassroomID" integer DEFAULT NULL,
+    "criScheduleDetailID" integer DEFAULT NULL, "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL,
+    "criPartTimeRate" numeric DEFAULT NULL, "criPay" boolean DEFAULT NULL) RETURNS TABLE ("ID" integer)
+LANGUAGE plpgsql AS $$
+DECLARE
+    att integer;
+BEGIN
+    SELECT a."AttendanceHistoryID" INTO att FROM "tblAttendanceHistory" a
+    WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = "criAttendanceDate"::date LIMIT 1;
+    IF att IS NULL THEN
+        INSERT INTO "tblAttendanceHistory" ("ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "Breakfast", "Lunch", "Snack", "Dinner")
+        VALUES ("criChildID", "criProviderID", nullif("criClassroomID", 0), "criAttendanceDate"::date, false, false, false, false)
+        RETURNING "AttendanceHistoryID" INTO att;
+    END IF;
+    RETURN QUERY INSERT INTO "tmpAttendanceHistoryDetail" ("AttendanceHistoryID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID",
+        "ScheduleDetailID", "RateTypeID", "FullTimeRate", "PartTimeRate", "Pay")
+    VALUES (att, "criTimeIn", "criTimeOut", coalesce("criHours", extract(epoch FROM "criTimeOut" - "criTimeIn") / 3600), nullif("criProgramID", 0),
+            nullif("criClassroomID", 0), nullif("criScheduleDetailID", 0), nullif("criRateTypeID", 0), "criFullTimeRate", "criPartTimeRate", coalesce("criPay", true))
+    RETURNING "AttendanceHistoryDetailID";
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_Update"("criAttendanceHistoryDetailID" integer DEFAULT NULL,
+    "criAttendanceDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criTimeIn" timestamp DEFAULT NULL,
+    "criTimeOut" timestamp DEFAULT NULL, "criHours" numeric DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criClassroomID" integer DEFAULT NULL,
+    "criScheduleDetailID" integer DEFAULT NULL, "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL,
+    "criPartTimeRate" numeric DEFAULT NULL, "criPay" boolean DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" SET "TimeIn" = "criTimeIn", "TimeOut" = "criTimeOut",
+                   "Hours" = coalesce("criHours", extract(epoch FROM "criTimeOut" - "criTimeIn") / 3600), "ProgramID" = nullif("criProgramID", 0),
+                   "ClassroomID" = nullif("criClassroomID", 0), "ScheduleDetailID" = nullif("criScheduleDetailID", 0), "RateTypeID" = nullif("criRateTypeID", 0),
+                   "FullTimeRate" = "criFullTimeRate", "PartTimeRate" = "criPartTimeRate", "Pay" = coalesce("criPay", "Pay")
+               WHERE "AttendanceHistoryDetailID" = "criAttendanceHistoryDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_Delete"("criAttendanceHistoryDetailID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tmpAttendanceHistoryDetail" WHERE "AttendanceHistoryDetailID" = "criAttendanceHistoryDetailID" RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateRates"("criAttendanceHistoryID" integer DEFAULT NULL,
+    "criRateTypeID" integer DEFAULT NULL, "criFullTimeRate" numeric DEFAULT NULL, "criPartTimeRate" numeric DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" SET "RateTypeID" = "criRateTypeID", "FullTimeRate" = "criFullTimeRate", "PartTimeRate" = "criPartTimeRate"
+               WHERE "AttendanceHistoryID" = "criAttendanceHistoryID" RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The rate of the care time (1 full time, else part time) for the day, or (criUpdateAll) every day of the dates.
+CREATE OR REPLACE FUNCTION "sAttendanceHistoryDetail_TimeSheetEntry_UpdateRates_Bulk"("criAttendanceHistoryID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "cristopdate" timestamp DEFAULT NULL,
+    "criRateTypeID" integer DEFAULT NULL, "criCareTimeID" integer DEFAULT NULL, "criRates" numeric DEFAULT NULL, "criUpdateAll" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$
+    WITH u AS (UPDATE "tmpAttendanceHistoryDetail" t SET "RateTypeID" = "criRateTypeID",
+                   "FullTimeRate" = CASE WHEN "criCareTimeID" = 1 THEN "criRates" ELSE t."FullTimeRate" END,
+                   "PartTimeRate" = CASE WHEN "criCareTimeID" = 1 THEN t."PartTimeRate" ELSE "criRates" END
+               FROM "tblAttendanceHistory" a WHERE a."AttendanceHistoryID" = t."AttendanceHistoryID"
+                 AND CASE WHEN coalesce("criUpdateAll", 0) = 1
+                          THEN a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate" BETWEEN "criStartDate" AND "cristopdate"
+                          ELSE a."AttendanceHistoryID" = "criAttendanceHistoryID" END RETURNING 1)
+    SELECT count(*)::integer FROM u
+$$;
+
+-- The child's absence on the day: recorded with its type, or (type 0) taken away.
+CREATE OR REPLACE FUNCTION "AttendanceHistoryDetail_TimeSheetEntry_UpdateAbsences"("criChildID" integer DEFAULT NULL,
+    "criAbsenceDate" timestamp DEFAULT NULL, "criAbsenceTypeID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblChildAbsence" WHERE "ChildID" = "criChildID" AND "AbsenceStartDate"::date = "criAbsenceDate"::date
+                   AND "AbsenceStopDate"::date = "criAbsenceDate"::date RETURNING 1),
+    i AS (INSERT INTO "tblChildAbsence" ("AbsenceTypeID", "ChildID", "AbsenceStartDate", "AbsenceStopDate", "EntryDate")
+          SELECT "criAbsenceTypeID", "criChildID", "criAbsenceDate"::date, "criAbsenceDate"::date, localtimestamp
+          WHERE coalesce("criAbsenceTypeID", 0) > 0 AND (SELECT count(*) FROM d) >= 0 RETURNING 1)
+    SELECT count(*)::integer FROM i
+$$;
+
+-- The schedule's other rates (tblOtherRateType).
+CREATE OR REPLACE FUNCTION "ppOtherRates"(scheds integer[])
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT o."OtherRateTypeID", rt."RateType", ct."CareTime", pt."PaymentType", o."Description", o."Rate", o."RateTypeID", o."CareTimeID", o."PaymentTypeID"
+    FROM "tblOtherRateType" o LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = o."RateTypeID" LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = o."CareTimeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = o."PaymentTypeID"
+    WHERE o."ScheduleID" = ANY (scheds) ORDER BY o."OtherRateTypeID"
+$$;
+
+CREATE OR REPLACE FUNCTION "GetScheduleOtherRates"("criScheduleID" integer DEFAULT NULL, "criScheduleDetailID" integer DEFAULT NULL,
+    "criCareTimeCode" text DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL, "criAction" integer DEFAULT NULL)
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ppOtherRates"(ARRAY["criScheduleID"])
+$$;
+
+-- The other rates of the child's schedules at the provider over the dates.
+CREATE OR REPLACE FUNCTION "GetAllActiveOtherRates"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Code" integer, "RateType" text, "CareTime" text, "PaymentType" text, "description" text, "Rate" numeric, "RateTypeID" integer,
+    "CareTimeID" integer, "PaymentTypeID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ppOtherRates"(ARRAY(SELECT s."ScheduleID" FROM "tblSchedule" s WHERE s."ChildID" = "criChildID" AND s."ProviderID" = "criProviderID"
+        AND coalesce(s."StartDate", "criStopDate") <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"))
+$$;
+
+-- A waived delinquent fee for the child at the provider over the dates (tblProviderPaymentWaivedDelinquentFee): the
+-- family fee the calculated payments take off, with their rate type and care time.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_CreateFeeOffset"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH i AS (INSERT INTO "tblProviderPaymentWaivedDelinquentFee" ("ChildID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Amount",
+                   "WaivedDelinquentFee")
+               SELECT "criChildID", "criProviderID", "criStartDate", "criStopDate", min(r."CareTimeID"), min(r."RateTypeID"),
+                      coalesce(sum(greatest(r."Rate" * coalesce(r."Units", 0) - r."Total", 0)), 0), 1
+               FROM "tblTimeSheetResult" r WHERE r."ChildID" = "criChildID" AND r."ProviderID" = "criProviderID"
+                 AND r."StartDate" <= "criStopDate" AND r."StopDate" >= "criStartDate" AND NOT r."InExcessOfMonthlyRMR"
+               RETURNING 1)
+    SELECT count(*)::integer FROM i
+$$;
+
+-- An attendance sheet (tblTimeSheet) to pay from: 0 when it can be, 1 when there is none, 2 when its dates are paid.
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_ValidateTimeSheetID"("criTimeSheetID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT CASE WHEN "ppDuplicates"(t."ChildID", t."ProviderID", 0, t."StartDate", t."StopDate", false) > 0 THEN 2 ELSE 0 END
+                     FROM "tblTimeSheet" t WHERE t."TimeSheetID" = "criTimeSheetID"), 1)
+$$;
+
+-- Each week's hours of the attendance being edited: those in evenings (ending after 6 pm) or at weekends, all of them,
+-- and the first's share (a fraction, as TotalWeeklyHours reads them).
+CREATE OR REPLACE FUNCTION "TimeSheetEntry_subAttendance_TotalEveningWeekend"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("WeekNum" integer, "EveningWeekendHours" numeric, "RegHours" numeric, "EveningWeekendPercent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT w."Week", coalesce(sum(h) FILTER (WHERE ew), 0), coalesce(sum(h), 0),
+           coalesce(round(coalesce(sum(h) FILTER (WHERE ew), 0) / nullif(sum(h), 0), 4), 0)
+    FROM (SELECT a."Week", coalesce(a."Hours", 0) AS h,
+                 extract(isodow FROM a."AttendanceDate") > 5 OR coalesce(a."TimeOut"::time > '18:00', false) AS ew
+          FROM "TimeSheetEntry_subAttendance"("criChildID", "criProviderID", "criStartDate", "criStopDate") a) w
+    GROUP BY w."Week" ORDER BY w."Week"
+$$;
+
+-- The child's division for a waived delinquent fee: 1 when the user may act on it.
+CREATE OR REPLACE FUNCTION "sfrmTimeSheetWaivedDelinquentFee_ValidateDivision"("criChildID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criControlNumber" text DEFAULT NULL,
+    "criScheduleOrPayment" text DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS TABLE ("Result" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "sfrmTimeSheetEntry_ValidateDivision"("criChildID", "criProviderID", "criProviderAPID", "criProgramID", "criDivisionID",
+        "criStartDate", "criStopDate", "criControlNumber", "criScheduleOrPayment", "criUserID")
+$$;
+
+-- Best interest absence days (absence type code BI) of the child in the fiscal year (from July) of a date, leaving out
+-- one absence and one day.
+CREATE OR REPLACE FUNCTION "ppBestInterestDays"(child integer, asof timestamp, skipabsence integer, skipday timestamp) RETURNS integer
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT (date_trunc('year', asof - interval '6 months') + interval '6 months')::date AS d1)
+    SELECT count(DISTINCT g::date)::integer FROM fy, "tblChildAbsence" x JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = x."AbsenceTypeID",
+        generate_series(greatest(x."AbsenceStartDate", fy.d1), least(x."AbsenceStopDate", fy.d1 + interval '1 year - 1 day'), interval '1 day') g
+    WHERE x."ChildID" = child AND trim(t."AbsenceTypeCode") = 'BI' AND x."ChildAbsenceID" IS DISTINCT FROM skipabsence
+      AND g::date IS DISTINCT FROM skipday::date
+$$;
+
+-- With the absence being entered for the day: the child's best interest days in its fiscal year.
+CREATE OR REPLACE FUNCTION "AttendanceEntry_ValidateBestInterest"("criChildID" integer DEFAULT NULL, "criAbsenceDate" timestamp DEFAULT NULL,
+    "criAbsenceTypeID" integer DEFAULT NULL, "criView" integer DEFAULT NULL) RETURNS TABLE ("Days" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ppBestInterestDays"("criChildID", "criAbsenceDate", NULL, "criAbsenceDate") + 1
+$$;
+
+-- With the absence being saved (its days in place of its old ones): the child's best interest days in its fiscal year.
+CREATE OR REPLACE FUNCTION "ChildAbsence_ValidateBestInterest"("criChildAbsenceID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAbsenceTypeID" integer DEFAULT NULL) RETURNS TABLE ("Days" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ppBestInterestDays"("criChildID", "criStartDate", "criChildAbsenceID", NULL) + ("criStopDate"::date - "criStartDate"::date + 1)
+$$;
+
+-- The share of the schedule's hours of the payment type in evenings or at weekends (percent) for the RMR multiplier.
+CREATE OR REPLACE FUNCTION "ValidateRMR_EveningWeekendPercentage"("criScheduleID" integer DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL) RETURNS TABLE ("Percent" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "TimeSheetEdit_CalculateEveningWeekendPercent"("criScheduleID", "criPaymentTypeID")
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmTimeSheetEntry_ClearResults"("criUserID" integer DEFAULT NULL) RETURNS integer
@@ -1262,6 +1533,124 @@ RETURNS integer LANGUAGE sql AS $$
                      AND ("criExportStartDate" IS NULL OR l."ExportDate" >= "criExportStartDate")
                      AND ("criExportStopDate" IS NULL OR l."ExportDate" < "criExportStopDate"::date + 1)) RETURNING 1)
     SELECT count(*)::integer FROM u
+$$;
+
+-- Check printing (VoucherReport PrintCheckReport): each voucher (not void, paid by check) the criteria select that no
+-- check pays yet gets a check numbered from criRptCheckNumberStart (else the bank account's next number), dated
+-- criRptCheckDate; the bank account's next number moves on. A duplicate run (criDuplicateRun) prints the checks that
+-- pay the vouchers again, numbers unchanged; criRptPreviouslyPrinted adds them to a first run. A row a payment line.
+CREATE OR REPLACE FUNCTION "srptCheck_CARENET"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criDuplicateRun" boolean DEFAULT NULL, "criProviderAddress" integer DEFAULT NULL, "criRptBankAccountID" integer DEFAULT NULL,
+    "criRptCheckNumberStart" integer DEFAULT NULL, "criRptCheckDate" timestamp DEFAULT NULL, "criRptPreviouslyPrinted" boolean DEFAULT NULL)
+RETURNS TABLE ("CheckNumber" integer, "CheckDate" timestamp, "CheckTotal" numeric, "TotalString" text, "VoucherID" integer, "PayTo" text,
+    "PayToAddress" text, "PayToCityStateZip" text, "PayToFooter" text, "ProviderName" text, "ChildName" text, "ProgramID" integer, "ProgramName" text,
+    "StartDate" timestamp, "StopDate" timestamp, "Units" numeric, "Rate" numeric, "RateType" text, "CareTime" text, "Total" numeric,
+    "IsDummyRecord" integer, "DuplicateValue" integer, "DuplicateRun" boolean, "DirectDeposit" boolean, "PageCounter" integer, "DetailCount" integer,
+    "CurrentTime" text, "stub" integer, "lastpage" integer, "AgencyName" text, "AgencyAddress" text, "AgencyCityStateZip" text, "AgencyPhone" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "BankName" text, "BankAddress1" text, "BankAddress2" text, "BankCity" text,
+    "BankState" text, "BankZipCode" text, "BankIdentificationNumber1" text, "BankIdentificationNumber2" text, "TransitNumber" text,
+    "AccountNumber" text, "Signature1" text, "Signature2" text, "Logo" text, "QUADELIOPage" integer)
+LANGUAGE plpgsql AS $$
+DECLARE
+    v record;
+    num integer;
+    chk integer;
+    printed integer[] := '{}';
+BEGIN
+    IF NOT coalesce("criDuplicateRun", false) THEN
+        num := coalesce("criRptCheckNumberStart", (SELECT b."NextCheckNumber" FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID"), 1);
+        FOR v IN SELECT l."BatchID", l."VoucherID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+                 WHERE l."DataSource" = 1 AND NOT l."Void" AND l."CheckID" IS NULL AND (l."PayFamily" = 1 OR NOT coalesce(p."DirectDeposit", false))
+                 GROUP BY l."BatchID", l."VoucherID" HAVING sum(l."Total") > 0 ORDER BY l."BatchID", l."VoucherID" LOOP
+            INSERT INTO "tblCheck" ("CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
+            VALUES (num, nullif("criRptBankAccountID", 0), coalesce("criRptCheckDate", localtimestamp::date), localtimestamp, false, false, false)
+            RETURNING "CheckID" INTO chk;
+            UPDATE "tblAPLedger" u SET "CheckID" = chk WHERE u."BatchID" = v."BatchID" AND u."VoucherID" = v."VoucherID" AND NOT u."Void";
+            printed := printed || chk;
+            num := num + 1;
+        END LOOP;
+        UPDATE "tlkpBankAccount" SET "NextCheckNumber" = greatest("NextCheckNumber", num) WHERE "BankAccountID" = "criRptBankAccountID";
+    END IF;
+    IF coalesce("criDuplicateRun", false) OR coalesce("criRptPreviouslyPrinted", false) THEN
+        printed := printed || ARRAY(SELECT DISTINCT l."CheckID" FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."CheckID" IS NOT NULL AND NOT l."Void");
+    END IF;
+    RETURN QUERY
+    SELECT k."CheckNumber", k."CheckDate", t.total, to_char(t.total, 'FM999,999,990.00'), l."VoucherID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"),
+           coalesce(p."MailAddress1", p."Address1"), concat_ws(' ', coalesce(p."MailCity", p."City") || ',', coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode")),
+           '', p."ProviderName", c."FirstName" || ' ' || c."LastName", l."ProgramID", g."ProgramName", l."StartDate", l."StopDate", l."Units", l."Rate",
+           rt."RateType", ct."CareTime", l."Total", 0, coalesce("criDuplicateRun", false)::integer,
+           coalesce("criDuplicateRun", false), k."DirectDeposit", 1, t.lines::integer, to_char(localtimestamp, 'HH12:MI AM'), 0, 1,
+           a."AgencyName", a."Address1", concat_ws(' ', a."City" || ',', a."State", a."ZipCode"), a."Phone", a."City", a."State", a."ZipCode",
+           b."BankName", b."Address1", b."Address2", b."City", b."State", b."ZipCode", b."BankIdentificationNumber1", b."BankIdentificationNumber2",
+           b."TransitNumber", b."BankAccountNumber", '', '', '', 0
+    FROM "tblAPLedger" l
+    JOIN "tblCheck" k ON k."CheckID" = l."CheckID"
+    JOIN (SELECT x."CheckID", sum(x."Total") AS total, count(*) AS lines FROM "tblAPLedger" x WHERE NOT x."Void" GROUP BY x."CheckID") t ON t."CheckID" = k."CheckID"
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = l."ProgramID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
+    LEFT JOIN "tlkpBankAccount" b ON b."BankAccountID" = k."BankAccountID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE k."CheckID" = ANY (printed) AND NOT l."Void"
+    ORDER BY k."CheckNumber", l."LedgerID";
+END
+$$;
+
+-- Printing the selected vouchers' checks from criRptCheckNumberStart would reuse a number the bank account has
+-- printed: 1, else 0.
+CREATE OR REPLACE FUNCTION "CheckDuplicate"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criRptBankAccountID" integer DEFAULT NULL, "criRptCheckNumberStart" integer DEFAULT NULL,
+    "criRptCheckDate" timestamp DEFAULT NULL, "criRptPreviouslyPrinted" boolean DEFAULT NULL,
+    "criProviderAddress" integer DEFAULT NULL, "criDuplicateRun" boolean DEFAULT NULL)
+RETURNS TABLE ("Result" integer) LANGUAGE sql STABLE AS $$
+    WITH n AS (SELECT count(DISTINCT (l."BatchID", l."VoucherID")) AS checks FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+               WHERE l."DataSource" = 1 AND NOT l."Void" AND l."CheckID" IS NULL)
+    SELECT (EXISTS (SELECT 1 FROM "tblCheck" k, n WHERE k."BankAccountID" = "criRptBankAccountID"
+                    AND k."CheckNumber" BETWEEN "criRptCheckNumberStart" AND "criRptCheckNumberStart" + greatest(n.checks, 1) - 1))::integer
 $$;
 
 -- Voids (or restores) the payments of the voucher in the batch; a 0 leaves that number out (the VoucherVoid
