@@ -462,6 +462,8 @@ Public Class DatabaseUtilities
             Dim storeParm = Query.Parameters.AddWithValue(pm.ParameterName.TrimStart("@"c), If(pm.Value, DBNull.Value))
             ' A string (a form value passed on as typed) goes untyped, so PostgreSQL converts it to the parameter's type as SQL Server does.
             If TypeOf pm.Value Is String Then storeParm.NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Unknown
+            ' An enumeration value goes as its number, as SqlClient sends it.
+            If TypeOf pm.Value Is [Enum] Then storeParm.Value = Convert.ToInt32(pm.Value)
             storeParm.Direction = pm.Direction
             If pm.Direction <> ParameterDirection.Output Then Arguments.Add("""" & storeParm.ParameterName & """ => @" & storeParm.ParameterName)
         Next

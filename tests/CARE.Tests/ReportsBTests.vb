@@ -107,7 +107,9 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J127_J139_ExportsHoldTheRows()
+    Public Sub J123_J127_J139_ExportsHoldTheRows()
+        Assert.Contains(vbTab & "KID" & T.ToUpper() & vbTab & "KIM" & vbTab & "03012022" & vbTab, Report("/Reports/CDD801AReport/Export",
+                        "DivisionID=1&ProgramGroupID=0&Month=2&Year=2026&DataSource=1&ExcludePrivateFamilies=false&FileName=801AExport.txt"))
         Assert.Contains(",PAYEE " & T.ToUpper() & ",1234.5600,", Report("/Reports/CheckRegisterReport/Export", "DivisionID=1&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1"))
         Assert.Contains(",Kid" & T & ",Kim,03/01/2022,", Report("/Reports/DemographicDataExportReport/Export",
                         Fill("DivisionID=1&ProviderID={Prov}&ScheduleEffectiveDateFrom=1/1/2026&ScheduleEffectiveDateTo=12/31/2026&isExcelExport=1")))
