@@ -88,6 +88,19 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J121_J150_CriteriaFormsOpen()
+        For Each form In {"CD9608BReport", "CD9608Report", "CDD801AReport", "CDD801BReport", "CertificateReport", "CertificateStatusReport", "CheckRegisterReport",
+                          "ChildAbsenceReport", "ChildAgingReport", "ChildAndAdultCareFoodProgramReport", "ChildCareServiceAgreementReport",
+                          "ChildEmergencyContactReport", "ChildEmergencyContactReport/Criteria/" & Kid, "ComplianceReport", "ConsecutiveAbsenceReport",
+                          "ConsentForEmergencyMedicalTreatmentReport/Criteria/" & Kid, "ContractingDataFormReport/Criteria/" & Kid & "?CallerForm=2", "CW115Report",
+                          "CW115Report/ModifyHeader/1", "DailyMealCountReport", "DemographicDataExportReport", "EnhancedReferralListingReport",
+                          "EnrollmentActivityReport", "EnrollmentAttendanceRegisterReport", "EveningWeekendSchedulesReport", "FamilyContactStatusReport",
+                          "FamilyCorrespondenceReport/Criteria/" & Fam, "FamilyCountReport", "FamilyFeeActivityStatementReport", "FamilyFeeHistoryReport"}
+            Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J121_CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
         Dim header = Report("/Reports/CD9608BReport/SaveHeader/1", "VendorNumber=V{T}&AgencyContact=Ann&TelephoneNumber=555-0199")
         Assert.Contains("value=""V" & T & """", header)

@@ -10,6 +10,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
             MyBase.OnActionExecuting(filterContext)
             ObjectName = "ChildEmergencyContactInfoForm"
+            SetSecurityInformation()
             'Place the law enforcements on the view 
             ViewData("ClientSideValidations") = Validator.ClientSideValidations()
         End Sub
