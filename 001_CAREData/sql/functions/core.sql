@@ -39,6 +39,16 @@ DECLARE
     col record;
     highest integer := 0;
 BEGIN
+    -- A key that its table numbers itself (an identity column) comes from that column's sequence, past any row
+    -- already there, so that the keys taken here and those the database gives never meet.
+    SELECT c.table_name, c.column_name INTO col FROM information_schema.columns c
+    WHERE c.table_schema = current_schema() AND c.column_name = $1 AND c.is_identity = 'YES' LIMIT 1;
+    IF FOUND THEN
+        EXECUTE format('SELECT greatest(nextval(pg_get_serial_sequence(%L, %L)), coalesce(max(%I), 0) + 1) FROM %I',
+                       quote_ident(col.table_name), col.column_name, col.column_name, col.table_name) INTO "ID";
+        PERFORM setval(pg_get_serial_sequence(quote_ident(col.table_name), col.column_name), "ID");
+        RETURN;
+    END IF;
     IF NOT EXISTS (SELECT 1 FROM "tsysNextID" n WHERE n."Name" = $1) THEN
         FOR col IN SELECT c.table_name, c.column_name FROM information_schema.columns c
                    WHERE c.table_schema = current_schema() AND c.column_name = $1

@@ -694,13 +694,6 @@ LANGUAGE sql STABLE AS $$
     SELECT "ppBestInterestDays"("criChildID", "criAbsenceDate", NULL, "criAbsenceDate") + 1
 $$;
 
--- With the absence being saved (its days in place of its old ones): the child's best interest days in its fiscal year.
-CREATE OR REPLACE FUNCTION "ChildAbsence_ValidateBestInterest"("criChildAbsenceID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAbsenceTypeID" integer DEFAULT NULL) RETURNS TABLE ("Days" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT "ppBestInterestDays"("criChildID", "criStartDate", "criChildAbsenceID", NULL) + ("criStopDate"::date - "criStartDate"::date + 1)
-$$;
-
 -- The share of the schedule's hours of the payment type in evenings or at weekends (percent) for the RMR multiplier.
 CREATE OR REPLACE FUNCTION "ValidateRMR_EveningWeekendPercentage"("criScheduleID" integer DEFAULT NULL, "criPaymentTypeID" integer DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL) RETURNS TABLE ("Percent" numeric)
