@@ -159,6 +159,49 @@ Public Class SetupScreenTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub AgencyIsAddedGivenALogoEditedAndDeleted()
+        Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
+        PostWithFiles("/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
+        Dim id = Regex.Match(Site.GetPage("/Setup/Agency"), "<td>" & name & "</td>.*?/Setup/Agency/Edit/(\d+)\?", RegexOptions.Singleline).Groups(1).Value
+        Assert.Contains("No logo is stored.", Site.GetPage("/Setup/Agency/Edit/" & id))
+
+        ' Update saves the uploaded logo for the agency (SaveLogo), and DeleteLogo clears it.
+        PostWithFiles("/Setup/Agency/Update/" & id, "logo", "AgencyID", id, "Name", name & "E", "Inactive", "false")
+        Dim edit = Site.GetPage("/Setup/Agency/Edit/" & id)
+        Assert.Contains("value=""" & name & "E""", edit)
+        Assert.Contains("A logo is stored.", edit)
+        Site.Post("/Setup/Agency/DeleteLogo", "FileName", "Filepath", "AgencyID", id)
+        Assert.Contains("No logo is stored.", Site.GetPage("/Setup/Agency/Edit/" & id))
+
+        Assert.Contains("successfully deleted", Site.Post("/Setup/Agency/Delete/" & id))
+    End Sub
+
+    ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) and no signatures.</summary>
+    Private Function PostWithFiles(path As String, logo As String, ParamArray fields As String()) As String
+        Dim boundary = "care" & Guid.NewGuid().ToString("N")
+        Dim body As New System.Text.StringBuilder
+        For i = 0 To fields.Length - 2 Step 2
+            body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fields(i) & """" & vbCrLf & vbCrLf & fields(i + 1) & vbCrLf)
+        Next
+        For Each slot In {"Filepath", "Signature1", "Signature2"}
+            Dim content = If(slot = "Filepath", logo, Nothing)
+            body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & slot & """; filename=""" & If(content Is Nothing, "", "logo.png") & """" & vbCrLf & "Content-Type: image/png" & vbCrLf & vbCrLf & content & vbCrLf)
+        Next
+        body.Append("--" & boundary & "--" & vbCrLf)
+        Dim request = CType(WebRequest.Create("http://127.0.0.1:" & SiteFixture.Port & path), HttpWebRequest)
+        request.CookieContainer = Site.Cookies
+        request.Method = "POST"
+        request.ContentType = "multipart/form-data; boundary=" & boundary
+        Dim bytes = System.Text.Encoding.UTF8.GetBytes(body.ToString())
+        Using stream = request.GetRequestStream()
+            stream.Write(bytes, 0, bytes.Length)
+        End Using
+        Using response = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
+
     ''' <summary>The form's action, where its fields are posted.</summary>
     Private Shared Function FormAction(page As String) As String
         Return WebUtility.HtmlDecode(Regex.Match(page, "<form method=""post"" action=""([^""]*)"">").Groups(1).Value)

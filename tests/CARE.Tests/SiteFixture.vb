@@ -21,6 +21,14 @@ Public Class SiteFixture
 
     Public Sub New()
         RunScript("tools/start.sh")
+        SignIn()
+    End Sub
+
+    ''' <summary>
+    ''' Signs the administrator's session in; again after a test signs the administrator in elsewhere, which ends
+    ''' this session (SecureController.MultipleLogins).
+    ''' </summary>
+    Public Sub SignIn()
         Dim login = Fetch(New CookieContainer, "/Authentication/Login", Nothing)
         Dim dashboard = Fetch(Cookies, "/Authentication/Login", SignInForm(login, AdminPassword))
         If Not dashboard.Contains("<h2>Dashboard</h2>") Then Throw New InvalidOperationException("The administrator did not sign in: " & dashboard)
