@@ -45,3 +45,22 @@
     <% Next %>
 </table>
 <% If rows.Count = 0 Then %><p>No records.</p><% End If %>
+<%
+    ' A paged list (PaginatedList) links its other pages: its navigation action with its route values, the page,
+    ' and that action's other parameters from ViewData (the effective date or description the list is for).
+    If Model IsNot Nothing AndAlso Model.GetType().GetProperty("TotalPages") IsNot Nothing AndAlso Model.TotalPages > 1 Then
+        Dim navigation = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = Model.NavigationAction)
+%>
+<p class="pages">Page
+<%      For pageNumber As Integer = 1 To CInt(Model.TotalPages)
+            Dim values = New RouteValueDictionary(Model.NavigationRouteValues)
+            If navigation IsNot Nothing Then
+                For Each p In navigation.GetParameters()
+                    If Not values.ContainsKey(p.Name) AndAlso ViewData(p.Name) IsNot Nothing Then values(p.Name) = ViewData(p.Name)
+                Next
+            End If
+            values("Page") = pageNumber %>
+    <% If pageNumber = Model.PageIndex Then %><%= pageNumber %><% Else %><a href="<%= Url.Action(Model.NavigationAction, Model.NavigationController, values) %>"><%= pageNumber %></a><% End If %>
+<%      Next %>
+</p>
+<%  End If %>
