@@ -7,4 +7,13 @@
     <p><a href="<%= Url.Action("Add", New With {.parentId = parentId}) %>">Add <%= Html.Encode(ViewData("SetupItemDisplay")) %></a></p>
     <% If ViewContext.Controller.GetType().GetMethod("ShowSearch") IsNot Nothing Then Html.RenderPartial("_Search") %>
     <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
+    <%
+        ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy.
+        For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")))
+            Dim form = New ViewDataDictionary(ViewData)
+            form("FormAction") = other
+            form("FormMethod") = "get"
+            Html.RenderPartial("_ActionForm", Nothing, form)
+        Next
+    %>
 </asp:Content>
