@@ -357,19 +357,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 3, 4
 $$;
 
--- Written here because every attendance and fee check reaches it (SecurityValidator.CheckUserDataRestrictionRights):
--- the user's rights on a family as restricted by the providers its children are scheduled with. One row always;
--- each right is 0 when a provider-security row of the user for one of those providers withholds it, 1 when such
--- rows grant it, NULL when the user has no such rows.
-CREATE OR REPLACE FUNCTION "FamilyProvidersRestrictedRights"("criUserID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL)
-RETURNS TABLE ("CanView" integer, "CanAdd" integer, "CanEdit" integer, "CanDelete" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT min(ps."CanView"::integer), min(ps."CanAdd"::integer), min(ps."CanEdit"::integer), min(ps."CanDelete"::integer)
-    FROM "tlnkProviderSecurity" ps
-    WHERE ps."UserID" = "criUserID" AND ps."ProviderID" IN (
-        SELECT s."ProviderID" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" WHERE c."FamilyID" = "criFamilyID")
-$$;
-
 -- Attendance sheets (tblTimeSheet): the programs and providers of a child's schedules over the days; with no child,
 -- every active program (and no provider).
 CREATE OR REPLACE FUNCTION "NewTimeSheet_Program"("criChildID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
@@ -482,7 +469,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1, 2, 7
 $$;
 
--- Family fee calculations (the spCalc options that are the family fee part's): 3 fees for the fee entry screen
+-- Family fee calculations (spCalc, in payment.sql, hands its options other than 1 here): 3 fees for the fee entry screen
 -- (tblFamilyFeeResult), 4 adjustments of posted fees (tblFamilyFeeAdjustmentResult: the fee the schedules give now
 -- against the fee posted for the same child, program and days), 5 projections (tblFamilyFeeProjectionResult).
 -- Each replaces the user's earlier results for the criteria. Returns the rows written.
@@ -546,21 +533,6 @@ BEGIN
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END
-$$;
-
--- spCalc as the family fee screens call it (same parameters as the provider payment part's, which computes option 1
--- there): options 3 to 5 are spCalc_FamilyFee's.
-CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
-    "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
-    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
-    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
-    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
-    "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
-    "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
-LANGUAGE sql AS $$
-    SELECT CASE WHEN "criOption" IN (3, 4, 5) THEN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID",
-        "criProgramID", "criProgramGroupID", "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID",
-        "criPreviouslyBilled") ELSE 0 END
 $$;
 
 -- Fee entry (tblFamilyFeeResult): clear, list by family, duplicate check, division check, submit to the queue.
@@ -1119,4 +1091,141 @@ BEGIN
     GET DIAGNOSTICS n = ROW_COUNT;
     RETURN n;
 END
+$$;
+
+-- Cash receipt quick picks: the programs, and the providers, of the family's children's schedules (with criInvoiceID,
+-- the providers of that invoice's lines); criDisplayIDs adds the IDs to the names shown.
+CREATE OR REPLACE FUNCTION "CashReceiptProgram"("criFamilyID" integer DEFAULT NULL, "criProgramFilter" text DEFAULT NULL,
+    "criDisplayIDs" boolean DEFAULT NULL)
+RETURNS TABLE ("SortNumber" integer, "ProgramName" text, "ProgramCode" text, "ChildName" text, "ChildAge" numeric,
+    "ProgramID" integer, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (row_number() OVER (ORDER BY c."LastName", c."FirstName", p."ProgramName"))::integer,
+           p."ProgramName" || CASE WHEN "criDisplayIDs" THEN ' (' || p."ProgramID" || ')' ELSE '' END, p."ProgramCode",
+           c."FirstName" || ' ' || c."LastName", round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1),
+           p."ProgramID", min(s."StartDate"), max(s."StopDate")
+    FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+    JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    WHERE c."FamilyID" = "criFamilyID" AND (nullif("criProgramFilter", '') IS NULL
+          OR p."ProgramName" ILIKE '%' || "criProgramFilter" || '%' OR p."ProgramCode" ILIKE '%' || "criProgramFilter" || '%')
+    GROUP BY c."ChildID", c."FirstName", c."LastName", c."BirthDate", p."ProgramID", p."ProgramName", p."ProgramCode"
+$$;
+
+CREATE OR REPLACE FUNCTION "CashReceiptProvider"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+    "criDisplayIDs" boolean DEFAULT NULL)
+RETURNS TABLE ("SortNumber" integer, "ChildName" text, "ChildAge" numeric, "ProviderID" integer, "ProgramCode" text,
+    "ProviderName" text, "StartDate" timestamp, "StopDate" timestamp, "Display_PVName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (row_number() OVER (ORDER BY v."ProviderName", c."LastName"))::integer, c."FirstName" || ' ' || c."LastName",
+           round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1), v."ProviderID",
+           string_agg(DISTINCT p."ProgramCode", ', '), v."ProviderName", min(s."StartDate"), max(s."StopDate"),
+           v."ProviderName" || CASE WHEN "criDisplayIDs" THEN ' (' || v."ProviderID" || ')' ELSE '' END
+    FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" JOIN "tblProvider" v ON v."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID" LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    WHERE c."FamilyID" = "criFamilyID" AND (coalesce("criInvoiceID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblARLedger" l
+          WHERE l."InvoiceID" = "criInvoiceID" AND l."ProviderID" = v."ProviderID" AND l."ChildID" = c."ChildID"))
+    GROUP BY c."ChildID", c."FirstName", c."LastName", c."BirthDate", v."ProviderID", v."ProviderName"
+$$;
+
+-- The months a schedule was billed in: family fee invoices (tblARLedger) and provider payments (tblAPLedger).
+CREATE OR REPLACE FUNCTION "ScheduleInvoiceList"("criScheduleID" integer DEFAULT NULL)
+RETURNS TABLE ("Invoice_Issue_Date" text, "Report_Month" text, "Report_Year" integer, "InvoiceDate" timestamp,
+    "ReportDate" timestamp, "Type" text)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(x.issued, 'MM/DD/YYYY'), to_char(x.month, 'FMMonth'), extract(year FROM x.month)::integer, x.issued, x.month, x.kind
+    FROM (SELECT DISTINCT l."InvoiceDate" AS issued, date_trunc('month', l."StartDate") AS month, 'Family Fee' AS kind
+          FROM "tblARLedger" l WHERE l."ScheduleID" = "criScheduleID" AND NOT l."Void" AND l."StartDate" IS NOT NULL
+          UNION
+          SELECT DISTINCT l."LedgerDate", date_trunc('month', l."StartDate"), 'Provider Payment'
+          FROM "tblAPLedger" l WHERE l."ScheduleID" = "criScheduleID" AND l."StartDate" IS NOT NULL) x
+    ORDER BY x.month DESC, x.kind
+$$;
+
+-- Written here because cash receipt entry's invoice lines need it: an invoice's lines (program, provider; 0 for all)
+-- with their posted balance, what other unposted receipts apply to them, and whether the receipt applies to them.
+CREATE OR REPLACE FUNCTION "CashReceiptEntry_InvoiceDetail"("criInvoiceID" integer DEFAULT NULL, "criReferenceNumber" text DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "InvoiceDate" timestamp, "ProgramID" integer, "ProgramName" text, "InvoiceBalance" numeric,
+    "UnpostedBalance" numeric, "ProviderID" integer, "ProviderName" text, "Description" text, "AppliedToInvoiceDetail" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", min(l."InvoiceDate"), l."ProgramID", p."ProgramName", sum(l."Total"),
+           coalesce((SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID"
+                     AND r."ProgramID" = coalesce(l."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM l."ProviderID"
+                     AND r."ReferenceNo" IS DISTINCT FROM "criReferenceNumber"), 0),
+           l."ProviderID", v."ProviderName", string_agg(DISTINCT l."Description", ', '),
+           EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID" AND r."ReferenceNo" = "criReferenceNumber"
+                   AND r."ProgramID" = coalesce(l."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM l."ProviderID")
+    FROM "tblARLedger" l LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID" LEFT JOIN "tblProvider" v ON v."ProviderID" = l."ProviderID"
+    WHERE l."InvoiceID" = "criInvoiceID" AND NOT l."Void"
+      AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID") AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+    GROUP BY l."InvoiceID", l."ProgramID", p."ProgramName", l."ProviderID", v."ProviderName"
+    ORDER BY p."ProgramName", v."ProviderName"
+$$;
+
+-- Written here because cash receipt entry prints its receipts with it: the family's receipts, entered (tblCashReceiptResult)
+-- or posted (tblARLedger rows with a reference number other than fees and adjustments), one row per invoice applied
+-- to, with the family's and the agency's addresses. Criteria left 0 or NULL match everything.
+CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("TransactionDate" timestamp, "CashReceiptID" integer, "AppliedAmount" numeric, "FamilyAddress" text, "AgencyName" text,
+    "AgencyAddress" text, "AgencyPhone" text, "FamilyID" integer, "ReferenceNo" text, "TransactionAmount" numeric, "UserName" text,
+    "InvoiceInfo" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZip" text)
+LANGUAGE sql STABLE AS $$
+    WITH receipt AS (
+        SELECT r."CashReceiptID" AS id, r."FamilyID", r."InvoiceID", r."TransactionDate", r."ReferenceNo", r."PaymentAmount", r."AppliedAmount", r."UserID"
+        FROM "tblCashReceiptResult" r
+        UNION ALL
+        SELECT l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"
+        FROM "tblARLedger" l WHERE l."ReferenceNo" IS NOT NULL AND NOT l."Void"
+          AND l."TransactionTypeID" NOT IN (SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") IN ('F', 'A'))
+    )
+    SELECT r."TransactionDate", r.id, r."AppliedAmount", concat_ws(' ', f."Address1", f."Address2"), a."AgencyName",
+           concat_ws(' ', a."Address1", a."Address2"), a."Phone", r."FamilyID", r."ReferenceNo", r."PaymentAmount",
+           concat_ws(' ', u."FirstName", u."LastName"), 'Invoice ' || r."InvoiceID", f."PrimaryFirstName", f."PrimaryLastName",
+           f."City", f."State", f."ZipCode", a."City", a."State", a."ZipCode"
+    FROM receipt r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criFamilyID", 0) = 0 OR r."FamilyID" = "criFamilyID") AND (coalesce("criReceiptID", 0) = 0 OR r.id = "criReceiptID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND ("criTransactionStartDate" IS NULL OR r."TransactionDate" >= "criTransactionStartDate")
+      AND ("criTransactionStopDate" IS NULL OR r."TransactionDate" < "criTransactionStopDate" + interval '1 day')
+      AND (nullif("criReferenceNo", '') IS NULL OR r."ReferenceNo" = "criReferenceNo") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
+    ORDER BY r."FamilyID", r."ReferenceNo", r."InvoiceID"
+$$;
+
+-- The family fee statement's texts (tblFamilyFeeStatementSetting), saved and read by fee history's statement form.
+CREATE OR REPLACE FUNCTION "FamilyFeeStatement_SELVITOR"("criRemarksSection" text DEFAULT NULL, "criRemittanceInstructions" text DEFAULT NULL,
+    "criTearOffComments" text DEFAULT NULL, "criRemittanceName" text DEFAULT NULL, "criRemittanceAddress" text DEFAULT NULL,
+    "criRemittanceCity" text DEFAULT NULL, "criRemittanceState" text DEFAULT NULL, "criRemittanceZip" text DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyFeeStatementSetting" VALUES (0, "criRemarksSection", "criRemittanceInstructions", "criTearOffComments",
+        "criRemittanceName", "criRemittanceAddress", "criRemittanceCity", "criRemittanceState", "criRemittanceZip")
+    ON CONFLICT ("Format") DO UPDATE SET "RemarksSection" = EXCLUDED."RemarksSection", "RemittanceInstructions" = EXCLUDED."RemittanceInstructions",
+        "TearOffComments" = EXCLUDED."TearOffComments", "RemittanceName" = EXCLUDED."RemittanceName", "RemittanceAddress" = EXCLUDED."RemittanceAddress",
+        "RemittanceCity" = EXCLUDED."RemittanceCity", "RemittanceState" = EXCLUDED."RemittanceState", "RemittanceZip" = EXCLUDED."RemittanceZip"
+    RETURNING 1
+$$;
+
+CREATE OR REPLACE FUNCTION "GetFamilyFeeStatement_SELVITOR"()
+RETURNS TABLE ("RemarksSection" text, "RemittanceInstructions" text, "TearOffComments" text, "RemittanceName" text,
+    "RemittanceAddress" text, "RemittanceCity" text, "RemittanceState" text, "RemittanceZip" text)
+LANGUAGE sql STABLE AS $$
+    SELECT "RemarksSection", "RemittanceInstructions", "TearOffComments", "RemittanceName", "RemittanceAddress", "RemittanceCity",
+           "RemittanceState", "RemittanceZip" FROM "tblFamilyFeeStatementSetting" WHERE "Format" = 0
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyFeeStatement_QUAVIMEX"("criFormat" integer DEFAULT NULL, "criRemittanceInstructions" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyFeeStatementSetting" ("Format", "RemittanceInstructions") VALUES (coalesce("criFormat", 0), "criRemittanceInstructions")
+    ON CONFLICT ("Format") DO UPDATE SET "RemittanceInstructions" = EXCLUDED."RemittanceInstructions"
+    RETURNING 1
+$$;
+
+CREATE OR REPLACE FUNCTION "GetFamilyFeeStatement_QUAVIMEX"("criFormat" integer DEFAULT NULL)
+RETURNS TABLE ("RemittanceInstructions" text)
+LANGUAGE sql STABLE AS $$
+    SELECT "RemittanceInstructions" FROM "tblFamilyFeeStatementSetting" WHERE "Format" = coalesce("criFormat", 0)
 $$;
