@@ -420,12 +420,13 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
     (376, 'SMSUtilityForm', 'SMSUtilityForm', 1, 'SMSUtilityForm');
 
 -- case-family: the security objects that the family case file names for its fields and tabs (FamilyController
--- SubFormSecurity; SSN, birth date and attendance code are saved only where their object grants it), and the option
+-- SubFormSecurity; SSN, birth date and attendance code are saved only where their object grants it; the income/fee
+-- record's fee type and schedule fields), and the option
 -- that picks where a family's children's programs are read (0: child programs).
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + row_number() OVER (), n, n, 1, n
 FROM unnest(ARRAY['PrimaryDOB', 'SecondaryDOB', 'PrimarySSN', 'SecondarySSN', 'PrimaryAttendanceCode', 'SecondaryAttendanceCode',
-                  'FamilyLaserficheDocumentForm', 'FamilyFeeForm']) n
+                  'FamilyLaserficheDocumentForm', 'FamilyFeeForm', 'frmFamilyIncomeFee_FamilyFeeType', 'frmFamilyIncomeFee_FamilyFeeSchedule']) n
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
 SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'ProgramSource', '0';

@@ -193,4 +193,23 @@ Public Class FamilyScreenTests
         Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
     End Sub
+
+    ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>
+    <Fact>
+    Public Sub ReminderIsAddedChangedAndDeleted()
+        Dim id = AddFamily("Rem" & TestData.UniqueText())
+        Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
+        Assert.Contains("name=""SubmitFromAdd"" value=""True""", add)
+        Dim text = "Reminder " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", text, "ComplianceEntry", "false", "SelectTasks", ""}
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Create", fields.Concat({"SubmitFromAdd", "True"}).ToArray())
+        Dim reminderID = CInt(Sql("SELECT ""FamilyReminderID"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+
+        fields(5) = text & " changed"
+        Assert.Contains("The reminder was successfully updated!", Site.Post("/CaseManagement/Family/" & id & "/Reminders/Update/" & reminderID, fields.Concat({"SubmitFromAdd", "False"}).ToArray()))
+        Assert.Contains(text & " changed", Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Delete/" & reminderID)
+        Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+    End Sub
 End Class

@@ -1,0 +1,6 @@
+<%@ Page Title="Reminder" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Reminder: <%= Html.Encode(ViewData("FamilyName")) %></h2>
+    <% Html.RenderPartial("_ReminderForm", Model) %>
+    <p><%= Html.ActionLink("Back to the reminders", "Reminders", "Family", New With {.Area = "CaseManagement", .id = ViewData("FamilyID")}, Nothing) %></p>
+</asp:Content>

@@ -1,0 +1,12 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%-- A family reminder: its fields, and what FamilyReminderController.Create/Update read besides them: SubmitFromAdd
+     (whether the form was the add form), SelectTasks and the assigned compliance tasks (IDs, comma separated). --%>
+<% Dim adding = ViewData("Mode") Is Nothing AndAlso (Model Is Nothing OrElse Model.ID = 0) %>
+<% Html.RenderPartial("_ValidationErrors") %>
+<form method="post" action="<%= Url.Action(If(adding, "Create", "Update"), "FamilyReminder", New With {.Area = "CaseManagement", .familyID = ViewData("FamilyID"), .familyReminderID = If(adding, Nothing, Model.ID)}) %>">
+    <input type="hidden" name="SubmitFromAdd" value="<%= adding %>" />
+    <input type="hidden" name="SelectTasks" value="<%= If(ViewData("SelectTasks"), "").ToString() %>" />
+    <% Html.RenderPartial("_Fields", Model) %>
+    <p><label for="assigned_tasks">Compliance tasks</label> <input type="text" id="assigned_tasks" name="assigned_tasks" /></p>
+    <input type="submit" value="Save" />
+</form>
