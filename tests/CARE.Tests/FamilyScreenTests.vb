@@ -94,6 +94,8 @@ Public Class FamilyScreenTests
     <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
     <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
     <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
+    <InlineData("Employment", "/CaseManagement/FamilyEmployment/", "CompanyName", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
+    <InlineData("School", "/CaseManagement/FamilySchool/", "Name", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
