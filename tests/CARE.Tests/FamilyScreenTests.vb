@@ -214,4 +214,21 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/Family/" & id & "/Reminders/Delete/" & reminderID)
         Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
     End Sub
+
+    ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of
+    ''' family records (HF1 the family, HF2 its eligibilities) in the layout the import reads.</summary>
+    <Fact>
+    Public Sub CareRecordsExportListsTheFamily()
+        Dim lastName = "Exp" & TestData.UniqueText()
+        Dim id = AddFamily(lastName)
+        Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Export eligibility', 'EX') RETURNING ""EligibilityID"""))
+        Site.Post("/CaseManagement/Family/" & id & "/Eligibility/Create", "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Assert.Contains("name=""Export"" value=""true""", Site.GetPage("/CaseManagement/ImportExportCARERecords"))
+
+        Dim file = Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", "0", "ProgramGroupID", "0", "StartDate", "", "StopDate", "")
+        Dim family = file.Split({vbCrLf, vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("," & lastName.ToUpper() & ","))
+        Assert.StartsWith("HF1," & id & ",", family)
+        Assert.Equal(60, family.Split(","c).Length)
+        Assert.Contains("HF2," & id & "," & eligibility, file)
+    End Sub
 End Class

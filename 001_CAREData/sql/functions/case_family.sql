@@ -461,4 +461,64 @@ LANGUAGE sql STABLE AS $$
     WHERE n."FamilyID" = "criFamilyID"
     ORDER BY n."FamilyServiceNeedID", c."FamilyServiceNeedContactsID"
 $$;
+
+-- The CARE export of families (Home/UpdateExportCARERecords): one line a record in the layout that the CARE import
+-- (UpdateImportCARERecords) reads back, comma separated, empty for a missing value: HF1 the family (codes for relationship, ethnicity,
+-- language, county and termination reason), HF2 its eligibilities, HF3 its need statuses. The caller writes every
+-- row of every result set, its columns joined by commas; here each row is a whole line, families first, each
+-- family's records together. Families of the division (0: all) served in the period, with a child scheduled in a
+-- program of the program group when one is given.
+CREATE OR REPLACE FUNCTION "spExportCARE_Family"("criDivisionID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Line" text) LANGUAGE sql STABLE AS $$
+    WITH fam AS (
+        SELECT f.*, coalesce(nullif(f."FamilyUniqueID", ''), f."FamilyID"::text) AS uid
+        FROM "tblFamily" f
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND ("criStopDate" IS NULL OR f."FirstServedDate" IS NULL OR f."FirstServedDate" <= "criStopDate")
+          AND ("criStartDate" IS NULL OR f."TermDate" IS NULL OR f."TermDate" >= "criStartDate")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (
+                SELECT 1 FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+                JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+                JOIN "tlnkProgramGroupProgram" g ON g."ProgramID" = d."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"
+                WHERE c."FamilyID" = f."FamilyID"))
+    ),
+    lines AS (
+        SELECT f."FamilyID", 1 AS kind, 0 AS seq, concat_ws(',', 'HF1', f.uid, coalesce(to_char(f."FirstServedDate", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."CertStartDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."CertStopDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."TermDate", 'MM/DD/YYYY'), ''),
+               coalesce(r1."RelationshipCode", ''), coalesce(f."PrimaryFirstName", ''), coalesce(f."PrimaryLastName", ''),
+               coalesce(f."PrimarySSN", ''), coalesce(to_char(f."PrimaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."PrimaryGenderID"::text, ''),
+               coalesce(e1."EthnicityCode", ''), coalesce(l1."NativeLanguageCode", ''), coalesce(f."PrimaryHomePhone", ''),
+               coalesce(r2."RelationshipCode", ''), coalesce(f."SecondaryFirstName", ''), coalesce(f."SecondaryLastName", ''),
+               coalesce(f."SecondarySSN", ''), coalesce(to_char(f."SecondaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."SecondaryGenderID"::text, ''),
+               coalesce(e2."EthnicityCode", ''), coalesce(l2."NativeLanguageCode", ''), coalesce(f."SecondaryHomePhone", ''),
+               coalesce(f."Address1", ''), coalesce(f."Address2", ''), coalesce(f."City", ''), coalesce(f."State", ''),
+               coalesce(f."ZipCode", ''), coalesce(f."MailAddress1", ''), coalesce(f."MailAddress2", ''), coalesce(f."MailCity", ''),
+               coalesce(f."MailState", ''), coalesce(f."MailZipCode", ''), coalesce(f."PrimaryEmailAddress", ''),
+               coalesce(f."SecondaryEmailAddress", ''), coalesce(cn."FIPSCountyCode", ''), f."WaiveFee"::text, f."Spanish"::text, f."SingleParent"::text,
+               coalesce(f."CaseNumber", ''), coalesce(f."FoodProgramCaseNumber", ''), coalesce(f."CalWORKsID", ''),
+               coalesce(f."FDPIRID", ''), coalesce(f."KINGAPID", ''), coalesce(to_char(f."PaymentPlanDate", 'MM/DD/YYYY'), ''), f."SSNConsent"::text,
+               coalesce(to_char(f."CashAidTermDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."IneligibilityDate", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."Stage1Date", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage2Date", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage3Date", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."DiversionDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage1Stop", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage2Stop", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."Stage3Stop", 'MM/DD/YYYY'), ''), f."OnAid"::text, f."NoLongerOnAid"::text, f."TwoParent"::text, coalesce(t."TerminationReasonCode", ''))
+        FROM fam f
+        LEFT JOIN "tlkpRelationship" r1 ON r1."RelationshipID" = f."PrimaryRelationshipID"
+        LEFT JOIN "tlkpRelationship" r2 ON r2."RelationshipID" = f."SecondaryRelationshipID"
+        LEFT JOIN "tlkpEthnicity" e1 ON e1."EthnicityID" = f."PrimaryEthnicityID"
+        LEFT JOIN "tlkpEthnicity" e2 ON e2."EthnicityID" = f."SecondaryEthnicityID"
+        LEFT JOIN "tlkpNativeLanguage" l1 ON l1."NativeLanguageID" = f."PrimaryNativeLanguageID"
+        LEFT JOIN "tlkpNativeLanguage" l2 ON l2."NativeLanguageID" = f."SecondaryNativeLanguageID"
+        LEFT JOIN "tsysFIPSCounty" cn ON cn."FIPSCountyID" = f."FIPSCountyID"
+        LEFT JOIN "tlkpTerminationReason" t ON t."TerminationReasonID" = f."TerminationReasonID"
+        UNION ALL
+        SELECT f."FamilyID", 2, e."FamilyEligibilityID", concat_ws(',', 'HF2', f.uid, e."EligibilityID")
+        FROM fam f JOIN "tlnkFamilyEligibility" e ON e."FamilyID" = f."FamilyID"
+        UNION ALL
+        SELECT f."FamilyID", 3, n."FamilyNeedStatusID", concat_ws(',', 'HF3', f.uid, coalesce(s."NeedStatusCode", ''), coalesce(n."FamilyMemberID"::text, ''),
+               coalesce(to_char(n."StartDate", 'MM/DD/YYYY'), ''), coalesce(to_char(n."StopDate", 'MM/DD/YYYY'), ''))
+        FROM fam f JOIN "tlnkFamilyNeedStatus" n ON n."FamilyID" = f."FamilyID" JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = n."NeedStatusID"
+    )
+    SELECT x.line FROM (SELECT l."FamilyID", l.kind, l.seq, l.concat_ws AS line FROM lines l) x ORDER BY x."FamilyID", x.kind, x.seq
+$$;
 RESET check_function_bodies;
