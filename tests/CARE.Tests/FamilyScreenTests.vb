@@ -231,4 +231,20 @@ Public Class FamilyScreenTests
         Assert.Equal(60, family.Split(","c).Length)
         Assert.Contains("HF2," & id & "," & eligibility, file)
     End Sub
+
+    ''' <summary>The case file's own tabs save their fields: CalWORKs dates, the family fee's payment plan date and the
+    ''' social worker (created on the first save).</summary>
+    <Fact>
+    Public Sub CaseFileTabsSaveTheirFields()
+        Dim id = AddFamily("Tab" & TestData.UniqueText())
+        Dim cw = Site.Post("/CaseManagement/Family/UpdateCalWorks/" & id, "OnAid", "true", "CashAidTermDate", "06/30/2026")
+        Assert.Contains("value=""6/30/2026""", cw)
+        Site.Post("/CaseManagement/Family/UpdateFamilyFee/" & id, "PaymentPlanDate", "04/01/2026")
+        Assert.Contains("value=""4/1/2026""", Site.GetPage("/CaseManagement/Family/FamilyFee/" & id))
+        Dim worker = "Worker " & TestData.UniqueText()
+        Site.Post("/CaseManagement/Family/UpdateSocialWorker/" & id, "Name", worker, "Phone", "555-123-4567", "DCFS", "false", "FosterCare", "false")
+        Dim page = Site.GetPage("/CaseManagement/Family/SocialWorker/" & id)
+        Assert.Contains("value=""" & worker & """", page)
+        Assert.Contains("value=""5551234567""", page)
+    End Sub
 End Class

@@ -1,12 +1,4 @@
 <%@ Page Title="CalWORKs" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Family)" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
-    <% Html.RenderPartial("_FamilyHeader", Model) %>
-    <h3>CalWORKs</h3>
-    <% Html.RenderPartial("_ValidationErrors") %>
-    <form method="post" action="<%= Url.Action("UpdateCalWorks", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>">
-        <% ViewData("Fields") = New String() {"Stage1Date", "Stage2Date", "Stage3Date", "Stage1Stop", "Stage2Stop", "Stage3Stop", "CashAidTermDate", "IneligibilityDate",
-               "DiversionDate", "OnAid", "NoLongerOnAid", "TwoParent", "ActivityP", "ActivityS", "ActivityC", "DiversionP", "DiversionS", "DiversionC"} %>
-        <% Html.RenderPartial("_Fields", Model) %>
-        <input type="submit" value="Save" />
-    </form>
+    <% Html.RenderPartial("_CalWORKsForm", Model) %>
 </asp:Content>

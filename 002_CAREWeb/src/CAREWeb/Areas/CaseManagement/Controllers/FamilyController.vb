@@ -1861,7 +1861,7 @@ Public Class FamilyController
 
         ' Only the payment plan date changes here, and an empty post clears it. The division
         ' passed is the one just read, so the case update sees no division change.
-        _Family.PaymentPlanDate = Utilities.DefaultIfEmpty(familyFee("PaymentPlanDate"), Nothing)
+        _Family.PaymentPlanDate = If(Utilities.DefaultIfEmpty(familyFee("PaymentPlanDate"), Nothing) Is Nothing, CType(Nothing, Date?), CDate(familyFee("PaymentPlanDate")))
 
         Try
 
@@ -1902,7 +1902,7 @@ Public Class FamilyController
         'Try to find the family's current social worker record
         Try
             _Family = FamilyRepository.Find(ID)
-            _FamilySocialWorker = FamilyRepository.FamilySocialWorker(ID)
+            _FamilySocialWorker = If(FamilyRepository.FamilySocialWorker(ID), New FamilySocialWorker With {.Family = _Family})
         Catch ex As ModelValidationException
             'Display problems
             ProcessValidationErrors(ex, FamilyRepository)
