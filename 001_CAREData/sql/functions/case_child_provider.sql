@@ -583,18 +583,6 @@ BEGIN
 END
 $$;
 
--- ScheduleNOACertificateRepository.RequiredDocuments: the provider documents the certificate asks for
--- (tlnkProviderNOARequiredDocument) when criAssigned is 1, else the others, by name.
-CREATE OR REPLACE FUNCTION "ScheduleProviderRequestDocumentation_RequiredDocuments"("criCertificateID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
-RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
-LANGUAGE sql STABLE AS $$
-    SELECT d."ProviderRequiredDocumentID", d."ProviderRequiredDocumentCode", d."ProviderRequiredDocument", d."PortalCode"
-    FROM "tlkpProviderRequiredDocument" d
-    WHERE EXISTS (SELECT 1 FROM "tlnkProviderNOARequiredDocument" l WHERE l."CertificateID" = "criCertificateID"
-                  AND l."ProviderRequiredDocumentID" = d."ProviderRequiredDocumentID") = (coalesce("criAssigned", 0) = 1)
-    ORDER BY d."ProviderRequiredDocument"
-$$;
-
 -- ChildAbsenceRepository.CountAbsences (the absences tab's counts): the child's days of absence in the fiscal
 -- year (from 1 July) of today: excused and unexcused types, best-interest (BI) and unexcused-paid (UP) days.
 CREATE OR REPLACE FUNCTION "sfrmChild_AbsenceCount"("criChildID" integer DEFAULT NULL)
@@ -913,4 +901,32 @@ RETURNS void
 LANGUAGE sql AS $$
     UPDATE "tlnkFamilyReminder" r SET "SpecialistID" = "criNewPrimarySpecialistID", "UpdateDate" = localtimestamp
     WHERE r."FamilyID" = "criFamilyID" AND r."SpecialistID" IS NOT DISTINCT FROM "criOldPrimarySpecialistID" AND r."CompletionDate" IS NULL
+$$;
+
+-- The provider documents among the linked ones (criAssigned 1), or the others, by name: the required-document
+-- lists of a schedule's certificate and of a provider's request for documentation.
+CREATE OR REPLACE FUNCTION "ProviderRequiredDocumentChoice"("linked" integer[], "criAssigned" smallint)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocumentID", d."ProviderRequiredDocumentCode", d."ProviderRequiredDocument", d."PortalCode"
+    FROM "tlkpProviderRequiredDocument" d
+    WHERE (d."ProviderRequiredDocumentID" = ANY ("linked")) = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ProviderRequiredDocument"
+$$;
+
+-- ScheduleNOACertificateRepository.RequiredDocuments: those of the certificate (tlnkProviderNOARequiredDocument).
+CREATE OR REPLACE FUNCTION "ScheduleProviderRequestDocumentation_RequiredDocuments"("criCertificateID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ProviderRequiredDocumentChoice"(ARRAY(SELECT l."ProviderRequiredDocumentID" FROM "tlnkProviderNOARequiredDocument" l
+                                                          WHERE l."CertificateID" = "criCertificateID"), "criAssigned")
+$$;
+
+-- ProviderRequestForDocumentationRepository.RequiredDocuments: those of the request (tlnkProviderRequestDocumentationDetail).
+CREATE OR REPLACE FUNCTION "ProviderRequestForDocumentation_RequiredDocumentList"("criProviderRequestForDocumentationID" integer DEFAULT NULL,
+    "criAssigned" smallint DEFAULT NULL)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ProviderRequiredDocumentChoice"(ARRAY(SELECT l."ProviderRequiredDocumentID" FROM "tlnkProviderRequestDocumentationDetail" l
+                                                          WHERE l."ProviderRequestDocumentationID" = "criProviderRequestForDocumentationID"), "criAssigned")
 $$;
