@@ -485,3 +485,12 @@ INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
+-- System options that the provider payment screens, the voucher export and check printing read without a default
+-- (formats: the standard ones; switches off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT v.n, v.v FROM (VALUES
+        ('VoucherExportFormat', '0'), ('ExportFileSummaryReport', 'False'), ('DirectDepositExportFormat', '1'),
+        ('EnableDirectDepositExport', 'False'), ('CheckFormat', '1'), ('CheckStubFormat', '0'), ('PrintCheckNumber', '1'),
+        ('TimeSheetPreventExcessOfMonthlyRMR', '0'), ('IgnoreEveningWeekend', '0'), ('PreVoucherReportFormat', '0'),
+        ('VoucherReportFormat', '0'), ('ApplyProviderPaymentQueueFilter', 'False')) v(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
