@@ -1,9 +1,6 @@
 <%@ Page Title="New child" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Child)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <h2>New child<%= If(ViewData("FamilyName") Is Nothing, "", " of family " & Html.Encode(ViewData("FamilyName"))) %></h2>
-<% If ViewData("ValidationErrors") IsNot Nothing Then %>
-<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
-<% End If %>
 <form method="post" action="<%= Url.Action("Create", "Child") %>">
     <label for="familyID">Family ID</label> <%= Html.TextBox("familyID", If(ViewData("FamilyID"), Model.FamilyID)) %>
     <% Html.RenderPartial("_ChildFields", Model) %>

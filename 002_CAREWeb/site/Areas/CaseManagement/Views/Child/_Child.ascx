@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.Child)" %>
-<%-- The child's heading, its tabs (ChildController's actions) and the validation messages of the request. --%>
+<%-- The child's heading and its tabs (ChildController's actions). --%>
 <h2>Child <%= Model.ID %>: <%= Html.Encode(Model.FirstName & " " & Model.LastName) %></h2>
 <p>
 <% For Each tab In {"Show", "Status", "Race", "SpecialNeeds", "Schedules", "Program", "LOA", "NoCareReason", "Transfer", "Immunization", "School", "FixedPayment", "CD9608", "EmergencyContactInfo", "Payments", "Absences"} %>
@@ -7,6 +7,3 @@
 <% Next %>
     <%= Html.ActionLink("Add schedule", "Add", "Schedule", New With {.parentId = Model.ID}, Nothing) %>
 </p>
-<% If ViewData("ValidationErrors") IsNot Nothing Then %>
-<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
-<% End If %>

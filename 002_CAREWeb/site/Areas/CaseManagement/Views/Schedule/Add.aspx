@@ -2,9 +2,6 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Dim child = TryCast(ViewData("Child"), CAREData.Child) %>
 <h2>New schedule<%= If(child Is Nothing OrElse child.ID = 0, "", " for child " & child.ID & ": " & Html.Encode(child.FirstName & " " & child.LastName)) %></h2>
-<% If ViewData("ValidationErrors") IsNot Nothing Then %>
-<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
-<% End If %>
 <% If Model.ChildID = 0 AndAlso child IsNot Nothing Then Model.ChildID = child.ID %>
 <form method="post" action="<%= Url.Action("Create", "Schedule") %>">
     <% Html.RenderPartial("_ScheduleFields", Model) %>

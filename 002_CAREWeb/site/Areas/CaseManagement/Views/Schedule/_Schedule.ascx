@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.Schedule)" %>
-<%-- The schedule's heading, its tabs (ScheduleController's actions) and the validation messages of the request. --%>
+<%-- The schedule's heading and its tabs (ScheduleController's actions). --%>
 <h2>Schedule <%= Model.ID %>: child <%= Model.ChildID %>, provider <%= Model.ProviderID %></h2>
 <p>
 <% For Each tab In {"Show", "Dashboard", "Regular", "Vacation", "OtherRates", "FixedFees", "NOACertificate", "Compliance", "Invoice"} %>
@@ -9,6 +9,3 @@
     <%= Html.ActionLink("Child", "Show", "Child", New With {.id = Model.ChildID}, Nothing) %> |
     <%= Html.ActionLink("Provider", "Show", "Provider", New With {.id = Model.ProviderID}, Nothing) %>
 </p>
-<% If ViewData("ValidationErrors") IsNot Nothing Then %>
-<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
-<% End If %>

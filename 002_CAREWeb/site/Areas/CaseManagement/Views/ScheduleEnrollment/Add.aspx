@@ -2,9 +2,6 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <%-- The row's fields, as ScheduleEnrollmentController.BindModel binds them. --%>
 <h2>New schedule row (schedule <%= ViewData("parentId") %>, payment type <%= ViewData("PaymentTypeCode") %>)</h2>
-<% If ViewData("ValidationErrors") IsNot Nothing Then %>
-<ul class="errors"><% For Each e In ViewData("ValidationErrors") %><li><%= Html.Encode(e.Field) %>: <%= e.Message %></li><% Next %></ul>
-<% End If %>
 <% Dim V = Function(n As String) GetType(CAREData.ScheduleDetailTemp).GetProperty(n).GetValue(Model, Nothing) %>
 <form method="post" action="<%= Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0), .action = "Create", .paymentTypeCode = ViewData("PaymentTypeCode")}) %>">
 <%= Html.Hidden("ScheduleID", ViewData("parentId")) %>
