@@ -930,3 +930,13 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "ProviderRequiredDocumentChoice"(ARRAY(SELECT l."ProviderRequiredDocumentID" FROM "tlnkProviderRequestDocumentationDetail" l
                                                           WHERE l."ProviderRequestDocumentationID" = "criProviderRequestForDocumentationID"), "criAssigned")
 $$;
+
+-- ProviderLogNotesRepository.List (listed for utilities; the provider's log-notes tab needs it): the provider's log
+-- notes whose text holds criquery (all for an empty query), newest first.
+CREATE OR REPLACE FUNCTION "Provider_subLogNotes"("criProviderID" integer DEFAULT NULL, "criquery" text DEFAULT NULL)
+RETURNS SETOF "tlnkProviderLog"
+LANGUAGE sql STABLE AS $$
+    SELECT l.* FROM "tlnkProviderLog" l
+    WHERE l."ProviderID" = "criProviderID" AND (coalesce("criquery", '') = '' OR l."LogNotes" ILIKE '%' || "criquery" || '%')
+    ORDER BY l."LogDate" DESC NULLS LAST, l."ProviderLogID" DESC
+$$;
