@@ -125,7 +125,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' The sub-screens of the child (J004, J006, J007, J014), the provider (J051, J059, J062, J064, J068) and the
+    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J059, J062, J064, J068) and the
     ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
     ''' </summary>
     <Theory>
@@ -139,17 +139,21 @@ Public Class ChildProviderScreenTests
     <InlineData("/CaseManagement/Provider/{p}/LogNotes/Add", "Provider/LogNotes/{p}", "ProviderID={p}|LogDate=01/01/2027|LogNotes={u}")>
     <InlineData("/CaseManagement/ProviderPaymentAlert/Add?parentId={p}", "Provider/PaymentAlert/{p}", "ProviderID={p}|StartDate=01/01/2027|Description={u}")>
     <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}")>
+    <InlineData("/CaseManagement/Child/{c}/FixedPayment/Add", "Child/FixedPayment/{c}", "ChildID={c}|StartDate=01/01/2027|ProgramID={g}|Amount=10|Description={u}")>
+    <InlineData("/CaseManagement/ProviderContact/Add?parentId={p}", "Provider/Contact/{p}", "ProviderID={p}|Detail={d}")>
     Public Sub SubScreenAddsARowThatItsTabLists(addPath As String, tab As String, fields As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Dim unique = "Row" & TestData.UniqueText()
-        Dim fill = Function(text As String) text.Replace("{c}", childID.ToString()).Replace("{p}", providerID.ToString()).Replace("{s}", scheduleID.ToString()).Replace("{u}", unique)
+        Dim digits = (Math.Abs(unique.GetHashCode()) Mod 9000000 + 1000000).ToString()
+        Dim fill = Function(text As String) text.Replace("{c}", childID.ToString()).Replace("{p}", providerID.ToString()).Replace("{s}", scheduleID.ToString()) _
+                                                .Replace("{g}", ChildProviderData.NewProgram().ToString()).Replace("{d}", digits).Replace("{u}", unique)
         Dim form = Site.GetPage(fill(addPath))
         Dim action = Net.WebUtility.HtmlDecode(Regex.Match(form, "<form method=""post"" action=""([^""]+)"">").Groups(1).Value)
         Assert.NotEqual("", action)
         Site.Post(action, fill(fields).Split("|"c).SelectMany(Function(f) f.Split({"="c}, 2)).ToArray())
-        Assert.Contains(unique, Site.GetPage("/CaseManagement/" & fill(tab)))
+        Assert.Contains(If(fields.Contains("{d}"), digits, unique), Site.GetPage("/CaseManagement/" & fill(tab)))
     End Sub
 
     ''' <summary>J002's check: best-interest absence days are counted in the fiscal year against the maximum option.</summary>

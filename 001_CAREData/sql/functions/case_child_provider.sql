@@ -940,3 +940,15 @@ LANGUAGE sql STABLE AS $$
     WHERE l."ProviderID" = "criProviderID" AND (coalesce("criquery", '') = '' OR l."LogNotes" ILIKE '%' || "criquery" || '%')
     ORDER BY l."LogDate" DESC NULLS LAST, l."ProviderLogID" DESC
 $$;
+
+-- ChildSpecialNeedRepository.SetSpecialNeeds (listed for utilities; adding a special need runs it): each schedule
+-- of the child takes the special-needs RMR multiplier when a special need of the child overlaps its dates.
+CREATE OR REPLACE FUNCTION "SetSpecialNeedsRMRCheckBoxes"("criChildID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tblSchedule" s SET "SpecialNeedsRMRMultiplier" = EXISTS (
+        SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = s."ChildID"
+          AND coalesce(n."StartDate", '-infinity') <= coalesce(s."StopDate", 'infinity')
+          AND coalesce(n."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'))
+    WHERE s."ChildID" = "criChildID"
+$$;
