@@ -11,6 +11,10 @@ Public Class ChildProviderScreenTests
 
     Public Sub New(site As SiteFixture)
         Me.Site = site
+        ' A user is signed in in one session at a time (SecureController sends the others to the login): sign the
+        ' shared session in again, as another test class may have signed the administrator in elsewhere.
+        Dim login = site.Fetch(New Net.CookieContainer, "/Authentication/Login", Nothing)
+        site.Fetch(site.Cookies, "/Authentication/Login", SiteFixture.SignInForm(login, SiteFixture.AdminPassword))
     End Sub
 
     ''' <summary>J003: a child is added to a family (a missing birth date refused), found by the search and updated.</summary>
@@ -147,8 +151,9 @@ Public Class ChildProviderScreenTests
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Dim unique = "Row" & TestData.UniqueText()
         Dim digits = (Math.Abs(unique.GetHashCode()) Mod 9000000 + 1000000).ToString()
+        Dim programID = ChildProviderData.NewProgram()
         Dim fill = Function(text As String) text.Replace("{c}", childID.ToString()).Replace("{p}", providerID.ToString()).Replace("{s}", scheduleID.ToString()) _
-                                                .Replace("{g}", ChildProviderData.NewProgram().ToString()).Replace("{d}", digits).Replace("{u}", unique)
+                                                .Replace("{g}", programID.ToString()).Replace("{d}", digits).Replace("{u}", unique)
         Dim form = Site.GetPage(fill(addPath))
         Dim action = Net.WebUtility.HtmlDecode(Regex.Match(form, "<form method=""post"" action=""([^""]+)"">").Groups(1).Value)
         Assert.NotEqual("", action)
