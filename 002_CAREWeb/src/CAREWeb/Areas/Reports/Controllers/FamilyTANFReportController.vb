@@ -43,7 +43,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' Division is the only criterion here. An empty value is sent to the procedure as
             ' DBNull.
             Dim _parameters As SqlParameter() = New List(Of SqlParameter) From {
-                  New SqlParameter("@criDivisionID", DefaultIfEmpty(FixDataType(form("DivisionID"), SqlDbType.Date), DBNull.Value))
+                  New SqlParameter("@criDivisionID", DefaultIfEmpty(FixDataType(form("DivisionID"), SqlDbType.Int), DBNull.Value))
                  }.ToArray()
 
             Report = New FamilyTANFReport()

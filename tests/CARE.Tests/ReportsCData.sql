@@ -1,0 +1,64 @@
+-- Rows of one test world for the report tests (ReportsCTests.vb); __T__ is replaced by a unique tag. A security group
+-- with one right and an inactive user, a program and a
+-- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
+-- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
+-- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee.
+DO $$
+DECLARE
+    prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
+    fam int := (SELECT coalesce(max("FamilyID"), 0) + 1 FROM "tblFamily");
+    kid int := (SELECT coalesce(max("ChildID"), 0) + 1 FROM "tblChild");
+    sch int := (SELECT coalesce(max("ScheduleID"), 0) + 1 FROM "tblSchedule");
+    prog int := (SELECT coalesce(max("ProgramID"), 0) + 1 FROM "tblProgram");
+    cls int := (SELECT coalesce(max("ClassroomID"), 0) + 1 FROM "tblClassroom");
+    rt int := (SELECT coalesce(max("RateTypeID"), 0) + 1 FROM "tlkpRateType");
+    pt int := (SELECT coalesce(max("PaymentTypeID"), 0) + 1 FROM "tlkpPaymentType");
+    ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
+    ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
+    grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
+BEGIN
+    INSERT INTO "tlkpGroup" ("GroupID", "GroupName", "DisplayLicenseExpirationNotice") VALUES (grp, 'Group __T__', false);
+    INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
+    SELECT (SELECT coalesce(max("SecurityID"), 0) + 1 FROM "tlnkSecurity"), grp, min("ObjectID"), true, false, true, false FROM "tlkpObject";
+    INSERT INTO "tlkpUser" ("UserID", "GroupID", "FirstName", "LastName", "Logon", "PasswordDate", "PasswordExpirationDays", "ForcePasswordChange",
+        "LoggedIn", "WLLoggedIn", "DivisionID", "DivisionAdmin", "CELDivisionID", "CELDivisionAdmin", "Inactive")
+    VALUES ((SELECT coalesce(max("UserID"), 0) + 1 FROM "tlkpUser"), grp, 'Una', 'User__T__', 'u__T__', now(), 0, false, false, false, 1, false, 0, false, true);
+    INSERT INTO "tblProgram" ("ProgramID", "ProgramName", "ProgramCode", "Inactive", "RMRDescriptionID", "UseProviderRMR")
+    VALUES (prog, 'Program __T__', 'P__T__', false, 0, false), (prog + 1, 'Moved __T__', 'M__T__', false, 0, false);
+    INSERT INTO "tblProgramTransfer" ("ProgramTransferID", "UserID", "ProgramIDOriginal", "ProgramIDNew")
+    VALUES ((SELECT coalesce(max("ProgramTransferID"), 0) + 1 FROM "tblProgramTransfer"), 1, prog, prog + 1);
+    INSERT INTO "tblProvider" ("ProviderID", "ProviderName", "PayeeName", "TaxID", "ProviderAPID", "Address1", "City", "State", "ZipCode",
+        "ProviderCategory", "HoldPayments", "AbsenceCharge", "FCCNetwork", "Relative", "Denied", "SpanishSpeaking", "Paperless",
+        "TrustlineApproval", "AgencyOwnedCenter", "Purge", "ICReport", "RMRDescriptionID", "LimitPrograms", "InitialSave")
+    VALUES (prov, 'Provider __T__', 'Payee __T__', '99-__T__', 'AP__T__', '1 Main St', 'Town__T__', 'CA', '95000',
+        1, false, false, false, false, false, false, false, false, true, false, false, 0, 0, false);
+    INSERT INTO "tblClassroom" ("ClassroomID", "ProviderID", "ClassName", "MentalHealthCare") VALUES (cls, prov, 'Room __T__', false);
+    INSERT INTO "tblFamily" ("FamilyID", "PrimaryFirstName", "PrimaryLastName", "DivisionID", "CertStartDate", "CertStopDate",
+        "Address1", "City", "State", "ZipCode", "WaiveFee", "Spanish", "SingleParent", "Paperless", "SSNConsent", "Certified",
+        "OnAid", "NoLongerOnAid", "TwoParent", "SecondaryAddSMS", "PrimaryAddSMS")
+    VALUES (fam, 'Pat', 'Fam__T__', 1, '2026-01-01', '2026-12-31', '2 Oak St', 'Town__T__', 'CA', '95001',
+        false, false, true, false, false, true, true, false, false, false, false);
+    INSERT INTO "tblChild" ("FamilyID", "ChildID", "FirstName", "LastName", "BirthDate", "FirstEnrolled", "ConcurrentCare", "LOA",
+        "FosterChild", "GuardianChild", "Exclude9600", "CD9608OnFile", "EntryDate", "ExcludeFromFoodProgram")
+    VALUES (fam, kid, 'Kim', 'Kid__T__', '2022-03-01', '2026-01-01', false, false, false, false, false, false, now(), false);
+    INSERT INTO "tlkpRateType" ("RateTypeID", "RateType", "RateTypeCode") VALUES (rt, 'Hourly __T__', 'H');
+    INSERT INTO "tlkpPaymentType" ("PaymentTypeID", "PaymentType", "PaymentTypeCode", "ShowTSE") VALUES (pt, 'Care __T__', 'C__T__', true);
+    INSERT INTO "tblSchedule" ("ScheduleID", "ChildID", "ProviderID", "ClassroomID", "StartDate", "StopDate", "WeeklyHoursRegular",
+        "PrimaryProvider", "IncludeInProjection", "IncludeInFamilyFee", "PayFamily", "Related", "SiblingDiscount", "PayActual",
+        "PayEnrolled", "Premium", "SpecialNeedsRMRMultiplier", "UseCurrentDate", "EntryDate", "AgeGroupID")
+    VALUES (sch, kid, prov, cls, '2026-01-01', '2026-12-31', 40, true, true, true, false, false, false, false, false, false, false, false, now(), 0);
+    INSERT INTO "tblScheduleDetail" ("ScheduleDetailID", "ScheduleID", "PaymentTypeID", "RateTypeID", "ProgramID", "Hours", "FullTimeRate",
+        "StartTime", "StopTime", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+    VALUES ((SELECT coalesce(max("ScheduleDetailID"), 0) + 1 FROM "tblScheduleDetail"), sch, pt, rt, prog, 8, 987.65,
+        '1899-12-30 08:00', '1899-12-30 16:00', false, false, false, false, false, false, false, false);
+    INSERT INTO "tblFixedPayment" ("FixedPaymentID", "ChildID", "ProviderID", "ProgramID", "Description", "Amount", "StartDate", "StopDate", "Recurrence", "PaymentTypeID")
+    VALUES ((SELECT coalesce(max("FixedPaymentID"), 0) + 1 FROM "tblFixedPayment"), kid, prov, prog, 'Fixed __T__', 321.45, '2026-01-01', '2026-06-30', 1, pt);
+    INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
+        "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
+        "UserID", "Void", "Exported", "ExportDate", "TransferDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "ControlNumber")
+    VALUES (ap, '2026-03-05', '2026-03-06', 1, 500000 + ap, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, rt, 0, 617.28, 2, 1234.56,
+        false, 1, false, true, '2026-03-10', '2026-04-15', false, 0, false, false, false, false, 'CN__T__');
+    INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
+        "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
+    VALUES (ar, '2026-02-01', 1, 9000 + ar, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false);
+END $$;

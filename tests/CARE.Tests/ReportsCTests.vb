@@ -1,0 +1,94 @@
+Imports System.IO
+Imports System.Text
+Imports CAREData
+
+''' <summary>
+''' Report jobs J151–J180 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' rows (ReportsCData.sql, under a unique tag) back from the file that comes back (the PDF stand-in writes each text
+''' as "(text) Tj"); then the calculations that the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsCTests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "C" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Prov, Fam, Kid, Grp, Voucher As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", "ReportsCData.sql")).Replace("__T__", T))
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+        Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Grp = Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = 'Group " & T & "'")
+        Voucher = Sql("SELECT ""VoucherID"" FROM ""tblAPLedger"" WHERE ""ControlNumber"" = 'CN" & T & "'")
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens a report's criteria form, posts it; the file's text.</summary>
+    Private Function Report(path As String, ParamArray fields As String()) As String
+        Assert.Contains("<form", Site.GetPage(path.Substring(0, path.LastIndexOf("/"c))))
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
+    End Function
+
+    Private Shared Sub AssertPdf(file As String, ParamArray texts As String())
+        Assert.Contains("%PDF", file)
+        For Each s In texts
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J165_J180_DivisionListings()
+        AssertPdf(Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "1"), "Fam" & T & ", Pat", "Program " & T)
+        ' The division criterion is passed on: no family of ours in division 2.
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "2"))
+        AssertPdf(Report("/Reports/HourlyFTRateReport/DisplayReport", "DivisionID", "1"), "Provider " & T, "Pat Fam" & T, "Hourly " & T, "987.6500")
+    End Sub
+
+    <Fact>
+    Public Sub J178_GroupRightsAndUsers()
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
+                  "User" & T & ", Una", "u" & T, "Inactive")
+        Assert.DoesNotContain("u" & T, Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
+    End Sub
+
+    <Fact>
+    Public Sub J174_FixedPaymentSummary()
+        AssertPdf(Report("/Reports/FixedPaymentSummaryReport/DisplayReport", "Year", "2026", "Month", "3", "ProgramGroupID", "0", "ProgramID", "0"),
+                  "Kid" & T & ", Kim", "AP" & T, "Monthly", "321.4500")
+        ' Ended in June: not in force in July.
+        Assert.DoesNotContain("AP" & T, Report("/Reports/FixedPaymentSummaryReport/DisplayReport", "Year", "2026", "Month", "7"))
+    End Sub
+
+    <Fact>
+    Public Sub J172_J173_FiscalExportAndTransfer()
+        Dim v = Voucher.ToString()
+        AssertPdf(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
+                         "VoucherIDTo", v, "StartDate", "03/01/2026", "StopDate", "03/31/2026"),
+                  "March, 2026 for FY 2026", "Provider " & T, "Kid" & T & ", Kim", "Moved " & T, "150.0000", "1234.5600", v)
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1",
+                        "StartDate", "03/31/2026", "StopDate", "03/01/2026"))
+        ' The transfer total is the voucher less the family fee: 1234.56 - 150.
+        AssertPdf(Report("/Reports/FiscalTransferByVoucherExportMonthSummaryReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
+                         "VoucherIDTo", v, "TransferDateFrom", "04/01/2026", "TransferDateTo", "04/30/2026"),
+                  "Program " & T, "Moved " & T, "1084.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J177_FoodProgramSnackSheet()
+        AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
+    End Sub
+End Class
