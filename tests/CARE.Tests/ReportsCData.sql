@@ -2,7 +2,8 @@
 -- with one right and an inactive user, a program and a
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
--- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee.
+-- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April) and an NOA template.
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -32,7 +33,7 @@ BEGIN
         "TrustlineApproval", "AgencyOwnedCenter", "Purge", "ICReport", "RMRDescriptionID", "LimitPrograms", "InitialSave")
     VALUES (prov, 'Provider __T__', 'Payee __T__', '99-__T__', 'AP__T__', '1 Main St', 'Town__T__', 'CA', '95000',
         1, false, false, false, false, false, false, false, false, true, false, false, 0, 0, false);
-    INSERT INTO "tblClassroom" ("ClassroomID", "ProviderID", "ClassName", "MentalHealthCare") VALUES (cls, prov, 'Room __T__', false);
+    INSERT INTO "tblClassroom" ("ClassroomID", "ProviderID", "ClassName", "MentalHealthCare", "MaximumEnrollment") VALUES (cls, prov, 'Room __T__', false, 12);
     INSERT INTO "tblFamily" ("FamilyID", "PrimaryFirstName", "PrimaryLastName", "DivisionID", "CertStartDate", "CertStopDate",
         "Address1", "City", "State", "ZipCode", "WaiveFee", "Spanish", "SingleParent", "Paperless", "SSNConsent", "Certified",
         "OnAid", "NoLongerOnAid", "TwoParent", "SecondaryAddSMS", "PrimaryAddSMS")
@@ -60,5 +61,17 @@ BEGIN
         false, 1, false, true, '2026-03-10', '2026-04-15', false, 0, false, false, false, false, 'CN__T__');
     INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
-    VALUES (ar, '2026-02-01', 1, 9000 + ar, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false);
+    VALUES (ar, '2026-02-01', 1, 700000 + ar, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false),
+           (ar + 1, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee again __T__', 1, false),
+           (ar + 2, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 0, 'Fee March __T__', 1, false);
+    INSERT INTO "tblCashReceiptResult" ("CashReceiptID", "InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
+        "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
+    SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, 700000 + ar, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
+        0, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
+    FROM generate_series(1, 2) i;
+    INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
+        "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
+        "ReqRcpt", "ReqChange", "Checklist")
+    VALUES ((SELECT coalesce(max("NOATemplateID"), 0) + 1 FROM "tlkpNOATemplate"), 0, 0, 'Type __T__', 'Text __T__', true,
+        false, false, false, false, false, false, false, false, false, false, false, false, false);
 END $$;

@@ -91,4 +91,47 @@ Public Class ReportsCTests
         AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                          "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
     End Sub
+    <Fact>
+    Public Sub J161_NOATemplateListing()
+        AssertPdf(Report("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
+    End Sub
+
+    <Fact>
+    Public Sub J152_J154_FeeReceiptAndRegister()
+        AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
+                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT")
+        ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, "/Reports/FamilyFeeRegisterReport/DisplayReport", SiteFixture.Form("DivisionID", "1",
+                  "FamilyID", Fam.ToString(), "StartDate", "02/01/2026", "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"))),
+                  "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")
+    End Sub
+
+    <Theory>
+    <InlineData("FamilyFeesByClassroomReport")>
+    <InlineData("FamilyFeeSummaryByClassroomReport")>
+    Public Sub J155_J157_FeesByClassroomWithDuplicates(controller As String)
+        ' February billed on two invoices: both marked, the repeat taken back out (375.50 less 150).
+        AssertPdf(Report("/Reports/" & controller & "/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "DataSource", "1",
+                         "StartDate", "01/01/2026", "StopDate", "12/31/2026"),
+                  "Room " & T, "Kid" & T & ", Kim", "*", "375.5000", "-150.0000", "225.5000")
+    End Sub
+
+    <Fact>
+    Public Sub J158_FeeTaxCertificate()
+        ' The receipts applied in the year: 61 and 62.
+        AssertPdf(Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "01/01/2026",
+                         "StopDate", "12/31/2026", "FamilyTermShow", "2"), "Pat Fam" & T, "2 Oak St", "123.0000")
+        Assert.Contains("The effective stop date cannot occur before the effective start date.", Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport",
+                        "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026", "FamilyTermShow", "2"))
+    End Sub
+
+    <Fact>
+    Public Sub J179_HourlyChildCount()
+        ' Scheduled 8:00 to 16:00: counted in the half hours from 8:00 through 15:30 of each weekday.
+        Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                          "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
+        AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
+        Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" + ""_1600"" + ""_730"" " &
+                                 "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
 End Class

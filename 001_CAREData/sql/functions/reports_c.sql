@@ -179,3 +179,208 @@ LANGUAGE sql STABLE AS $$
       AND ("criClassroomID" = 0 OR s."ClassroomID" = "criClassroomID") AND ("criAgencyOwnedCenter" <> 1 OR pr."AgencyOwnedCenter")
     ORDER BY 1, 3, 4
 $$;
+
+-- The NOA templates of the setup screen's list.
+CREATE OR REPLACE FUNCTION "sfrmSetupNOATemplate_lstNOATemplate"()
+RETURNS TABLE ("NOATemplateID" integer, "NOACategory" text, "TemplateType" text, "NOAText" text, "Spanish" text)
+LANGUAGE sql STABLE AS $$
+    SELECT t."NOATemplateID"::int, c."NOACategory", t."TemplateType", t."NOAText", CASE WHEN t."Spanish" THEN 'Yes' ELSE 'No' END
+    FROM "tlkpNOATemplate" t LEFT JOIN "tlkpNOACategory" c ON c."NOACategoryID" = t."NOACategoryID"
+    ORDER BY c."NOACategory", t."TemplateType", t."NOATemplateID"
+$$;
+
+-- Family fee lines (the A/R ledger's billed fees, voids left out) whose service starts in the range.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeSummary"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("SpecialistName" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text,
+               "ProviderName" text, "ProgramCode" text, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text,
+               "RateType" text, "Rate" numeric, "Units" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", l."ChildID", c."LastName" || ', ' || c."FirstName",
+           pr."ProviderName", p."ProgramCode", l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", l."Rate", l."Units", l."Total"
+    FROM "tblARLedger" l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    WHERE NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL
+      AND l."StartDate" <= coalesce("criStopDate", 'infinity') AND coalesce(l."StopDate", l."StartDate") >= coalesce("criStartDate", '-infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR l."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID") AND ("criUserID" IS NULL OR l."UserID" = "criUserID")
+      AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+    ORDER BY 1, 3, 5, l."StartDate"
+$$;
+
+-- Family fee invoice lines by the child's classroom (the schedule the line bills), under the criteria. Void 1 keeps
+-- the voided lines only, else they are left out; PreviouslyBilled 1 keeps lines invoiced after their service month,
+-- 0 those invoiced in it, 2 (or none) all. A line whose child, program and service month was also billed on another
+-- invoice is marked "*" (its duplicates are srptFamilyFeesByClassroom_Duplicates).
+CREATE OR REPLACE FUNCTION "rptcFamilyFeeLines"(div integer, fam integer, s timestamp, e timestamp, kid integer, pg integer,
+    prog integer, spec integer, prov integer, cls integer, inv1 integer, inv2 integer, b1 integer, b2 integer, tt integer,
+    void integer, is1 timestamp, is2 timestamp, prev integer)
+RETURNS TABLE ("LedgerID" integer, "InvoiceID" integer, "InvoiceDate" timestamp, "FamilyID" integer, "ParentName" text,
+               "ChildID" integer, "ChildName" text, "ProgramCode" text, "ProgramName" text, "ProviderName" text, "ClassName" text,
+               "TransactionType" text, "RateType" text, "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric,
+               "DuplicateMarker" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."LedgerID", l."InvoiceID", l."InvoiceDate", l."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           l."ChildID", c."LastName" || ', ' || c."FirstName", p."ProgramCode", p."ProgramName", pr."ProviderName", cl."ClassName",
+           t."TransactionType", rt."RateType", l."Rate", l."Units", l."Total",
+           CASE WHEN EXISTS (SELECT 1 FROM "tblARLedger" d WHERE d."ChildID" = l."ChildID" AND d."ProgramID" = l."ProgramID"
+                             AND d."InvoiceID" <> l."InvoiceID" AND NOT coalesce(d."Void", false) AND d."PaymentMethodID" IS NULL
+                             AND date_trunc('month', d."StartDate") = date_trunc('month', l."StartDate")) THEN '*' ELSE '' END
+    FROM "tblARLedger" l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = l."ScheduleID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = coalesce(sc."ClassroomID",
+        (SELECT s2."ClassroomID" FROM "tblSchedule" s2 WHERE s2."ChildID" = l."ChildID" AND s2."ProviderID" = l."ProviderID"
+         AND s2."StartDate" <= l."StartDate" ORDER BY s2."StartDate" DESC LIMIT 1))
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    WHERE l."PaymentMethodID" IS NULL AND coalesce(l."Void", false) = (coalesce(void, 0) = 1)
+      AND l."StartDate" <= coalesce(e, 'infinity') AND coalesce(l."StopDate", l."StartDate") >= coalesce(s, '-infinity')
+      AND coalesce(l."InvoiceDate", l."LedgerDate")::date BETWEEN coalesce(is1, '-infinity')::date AND coalesce(is2, 'infinity')::date
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(fam, 0) = 0 OR l."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR l."ChildID" = kid) AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR p."ProgramGroupID" = pg) AND (coalesce(prov, 0) = 0 OR l."ProviderID" = prov)
+      AND (coalesce(cls, 0) = 0 OR cl."ClassroomID" = cls) AND (coalesce(tt, 0) = 0 OR l."TransactionTypeID" = tt)
+      AND (coalesce(inv1, 0) = 0 OR l."InvoiceID" >= inv1) AND (coalesce(inv2, 0) = 0 OR l."InvoiceID" <= inv2)
+      AND (coalesce(b1, 0) = 0 OR l."BatchID" >= b1) AND (coalesce(b2, 0) = 0 OR l."BatchID" <= b2)
+      AND (coalesce(prev, 2) NOT IN (0, 1) OR (date_trunc('month', l."InvoiceDate") > date_trunc('month', l."StartDate")) = (prev = 1))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+$$;
+
+CREATE OR REPLACE FUNCTION "srptFamilyFeesByClassroom"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criInvoiceIDStart" integer DEFAULT 0, "criInvoiceIDStop" integer DEFAULT 0, "criBatchIDStart" integer DEFAULT 0,
+    "criBatchIDStop" integer DEFAULT 0, "criTransactionTypeID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criInvoiceStartDate" timestamp DEFAULT NULL, "criInvoiceStopDate" timestamp DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ClassName" text, "ProgramName" text, "InvoiceID" integer, "InvoiceDate" timestamp,
+               "FamilyID" integer, "ParentName" text, "ChildID" integer, "ChildName" text, "TransactionType" text,
+               "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric, "DuplicateMarker" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProviderName", x."ClassName", x."ProgramName", x."InvoiceID", x."InvoiceDate", x."FamilyID", x."ParentName", x."ChildID",
+           x."ChildName", x."TransactionType", x."TransactionRate", x."TotalUnits", x."Total", x."DuplicateMarker"
+    FROM "rptcFamilyFeeLines"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramGroupID",
+        "criProgramID", "criSpecialistID", "criProviderID", "criClassroomID", "criInvoiceIDStart", "criInvoiceIDStop", "criBatchIDStart",
+        "criBatchIDStop", "criTransactionTypeID", "criVoid", "criInvoiceStartDate", "criInvoiceStopDate", "criPreviouslyBilled") x
+    ORDER BY 1, 2, 9, x."InvoiceID"
+$$;
+
+-- The marked lines of srptFamilyFeesByClassroom: every line billed for the same child, program and month, with the
+-- report's total (UnadjustedReportTotal) and each repeat after the first taken back out (AdjustmentTotal, summed by
+-- the report into its adjusted total).
+CREATE OR REPLACE FUNCTION "srptFamilyFeesByClassroom_Duplicates"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criInvoiceIDStart" integer DEFAULT 0, "criInvoiceIDStop" integer DEFAULT 0, "criBatchIDStart" integer DEFAULT 0,
+    "criBatchIDStop" integer DEFAULT 0, "criTransactionTypeID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criInvoiceStartDate" timestamp DEFAULT NULL, "criInvoiceStopDate" timestamp DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ClassName" text, "ProgramCode" text, "InvoiceID" integer, "InvoiceDate" timestamp,
+               "FamilyID" integer, "ParentName" text, "ChildID" integer, "ChildName" text, "TransactionType" text, "RateType" text,
+               "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric, "UnadjustedReportTotal" numeric, "AdjustmentTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT * FROM "rptcFamilyFeeLines"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramGroupID",
+        "criProgramID", "criSpecialistID", "criProviderID", "criClassroomID", "criInvoiceIDStart", "criInvoiceIDStop", "criBatchIDStart",
+        "criBatchIDStop", "criTransactionTypeID", "criVoid", "criInvoiceStartDate", "criInvoiceStopDate", "criPreviouslyBilled")),
+    d AS (SELECT x.*, row_number() OVER (PARTITION BY x."ChildID", x."ProgramCode", date_trunc('month', l."StartDate") ORDER BY x."InvoiceID") n
+          FROM x JOIN "tblARLedger" l ON l."LedgerID" = x."LedgerID" WHERE x."DuplicateMarker" = '*')
+    SELECT d."ProviderName", d."ClassName", d."ProgramCode", d."InvoiceID", d."InvoiceDate", d."FamilyID", d."ParentName", d."ChildID",
+           d."ChildName", d."TransactionType", d."RateType", d."TransactionRate", d."TotalUnits", d."Total",
+           (SELECT sum(x."Total") FROM x), CASE WHEN d.n > 1 THEN -d."Total" ELSE 0 END
+    FROM d ORDER BY d."ChildName", d."InvoiceID"
+$$;
+
+-- Each weekday of the range, each child scheduled in the classroom (SortBy: the child's name; SortBy 1 sorts by the
+-- start time) with a 1 in every half-hour from 7:30 to 22:00 that the schedule's hours cover; ChildCount is the
+-- day's children in the classroom, MaximumEnrollment the classroom's. AgencyOwnedCenter 1 keeps agency-owned centers.
+CREATE OR REPLACE FUNCTION "srptHourlyChildCount_Default"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS TABLE ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
+               "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint,
+               "FooterFlag" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer,
+               "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer,
+               "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer,
+               "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer,
+               "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", cl."MaximumEnrollment", g::timestamp d,
+               c."LastName" || ', ' || c."FirstName" "Child", min(sd."StartTime"::time) t1, max(sd."StopTime"::time) t2
+        FROM "tblSchedule" s
+        JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        CROSS JOIN generate_series(greatest("criStartDate", s."StartDate")::date, least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date, interval '1 day') g
+        WHERE extract(isodow FROM g) < 6 AND sd."StartTime" IS NOT NULL AND sd."StopTime" IS NOT NULL
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")
+        GROUP BY 1, 2, 3, 4, 5, 6, 7)
+    SELECT 1, k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."MaximumEnrollment", k.d, to_char(k.d, 'FMDay'), k."Child",
+           count(*) OVER (PARTITION BY k."ClassroomID", k.d), 0,
+           (t1 <= '07:30' AND t2 > '07:30')::int, (t1 <= '08:00' AND t2 > '08:00')::int, (t1 <= '08:30' AND t2 > '08:30')::int,
+           (t1 <= '09:00' AND t2 > '09:00')::int, (t1 <= '09:30' AND t2 > '09:30')::int, (t1 <= '10:00' AND t2 > '10:00')::int,
+           (t1 <= '10:30' AND t2 > '10:30')::int, (t1 <= '11:00' AND t2 > '11:00')::int, (t1 <= '11:30' AND t2 > '11:30')::int,
+           (t1 <= '12:00' AND t2 > '12:00')::int, (t1 <= '12:30' AND t2 > '12:30')::int, (t1 <= '13:00' AND t2 > '13:00')::int,
+           (t1 <= '13:30' AND t2 > '13:30')::int, (t1 <= '14:00' AND t2 > '14:00')::int, (t1 <= '14:30' AND t2 > '14:30')::int,
+           (t1 <= '15:00' AND t2 > '15:00')::int, (t1 <= '15:30' AND t2 > '15:30')::int, (t1 <= '16:00' AND t2 > '16:00')::int,
+           (t1 <= '16:30' AND t2 > '16:30')::int, (t1 <= '17:00' AND t2 > '17:00')::int, (t1 <= '17:30' AND t2 > '17:30')::int,
+           (t1 <= '18:00' AND t2 > '18:00')::int, (t1 <= '18:30' AND t2 > '18:30')::int, (t1 <= '19:00' AND t2 > '19:00')::int,
+           (t1 <= '19:30' AND t2 > '19:30')::int, (t1 <= '20:00' AND t2 > '20:00')::int, (t1 <= '20:30' AND t2 > '20:30')::int,
+           (t1 <= '21:00' AND t2 > '21:00')::int, (t1 <= '21:30' AND t2 > '21:30')::int, (t1 <= '22:00' AND t2 > '22:00')::int
+    FROM k ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN "criSortBy" = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+$$;
+
+-- Each family's fees paid in the range (applied cash receipts) for its tax certificate, with the agency's name and
+-- address. FamilyTermShow 1 keeps families terminated in [TermFrom, TermTo], 2 those not terminated, 0 all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeTaxCertificateReport"("criFamilyID" integer DEFAULT 0, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criFamilyTermShow" integer DEFAULT 0,
+    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "SecondaryFamilyName" text, "FamilyAddress" text, "FamilyCity" text,
+               "FamilyState" text, "FamilyZip" text, "PrimarySSN" text, "SecondarySSN" text, "StartYear" integer, "Total" numeric,
+               "AgencyName" text, "TaxID" text, "Image" bytea,
+               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
+           trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode", f."PrimarySSN", f."SecondarySSN",
+           extract(year FROM "criStartDate")::int, sum(r."AppliedAmount"),
+           a."AgencyName", a."FederalIDNumber", NULL::bytea,
+           a1."Location", a1."Phone", a1."Address1" || ', ' || a1."City" || ', ' || a1."State" || ' ' || a1."ZipCode", a1."Website",
+           a2."Location", a2."Phone", a2."Address1" || ', ' || a2."City" || ', ' || a2."State" || ' ' || a2."ZipCode",
+           a5."Location", a5."Phone", a5."Address1" || ', ' || a5."City" || ', ' || a5."State" || ' ' || a5."ZipCode",
+           a6."Location", a6."Phone", a6."Address1" || ', ' || a6."City" || ', ' || a6."State" || ' ' || a6."ZipCode"
+    FROM "tblFamily" f
+    JOIN "tblCashReceiptResult" r ON r."FamilyID" = f."FamilyID"
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = (SELECT min("AgencyID") FROM "tblAgency")
+    LEFT JOIN "tblAgency" a1 ON a1."AgencyID" = 1 LEFT JOIN "tblAgency" a2 ON a2."AgencyID" = 2
+    LEFT JOIN "tblAgency" a5 ON a5."AgencyID" = 5 LEFT JOIN "tblAgency" a6 ON a6."AgencyID" = 6
+    WHERE r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate"::date BETWEEN coalesce("criFamilyTermFrom", '-infinity')::date
+                                                     AND coalesce("criFamilyTermTo", 'infinity')::date))
+      AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
+    GROUP BY f."FamilyID", a."AgencyID", a1."AgencyID", a2."AgencyID", a5."AgencyID", a6."AgencyID"
+    HAVING sum(r."AppliedAmount") <> 0
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName"
+$$;
