@@ -435,6 +435,11 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
 
+-- reports-c: the security object that the family fee payment receipt report names.
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');
+
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
 

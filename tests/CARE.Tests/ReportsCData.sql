@@ -3,7 +3,7 @@
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April) and an NOA template.
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices and an NOA template.
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -69,6 +69,10 @@ BEGIN
     SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, 700000 + ar, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
         0, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
     FROM generate_series(1, 2) i;
+    INSERT INTO "tblFamilyPaymentPlanQueue" ("PaymentPlanQueueID", "FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount",
+        "NumberOfPayments", "Void", "InvoiceIDs", "EntryDate")
+    VALUES ((SELECT coalesce(max("PaymentPlanQueueID"), 0) + 1 FROM "tblFamilyPaymentPlanQueue"), fam, '2026-04-01', '2026-04-01', 'Plan __T__', 225.5,
+        3, false, (700000 + ar) || ',' || (700001 + ar), now());
     INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
         "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
         "ReqRcpt", "ReqChange", "Checklist")

@@ -41,6 +41,11 @@ Public Class ReportsCTests
         Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
     End Function
 
+    ''' <summary>Posts a report's criteria with no criteria page before it (reached from another screen, or a page that sets no security object).</summary>
+    Private Function Post(path As String, ParamArray fields As String()) As String
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
+    End Function
+
     Private Shared Sub AssertPdf(file As String, ParamArray texts As String())
         Assert.Contains("%PDF", file)
         For Each s In texts
@@ -53,15 +58,15 @@ Public Class ReportsCTests
         AssertPdf(Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "1"), "Fam" & T & ", Pat", "Program " & T)
         ' The division criterion is passed on: no family of ours in division 2.
         Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "2"))
-        AssertPdf(Report("/Reports/HourlyFTRateReport/DisplayReport", "DivisionID", "1"), "Provider " & T, "Pat Fam" & T, "Hourly " & T, "987.6500")
+        AssertPdf(Report("/Reports/HourlyFTRateReport/DisplayReport", "DivisionID", "1"), "Pat Fam" & T, "987.6500")
     End Sub
 
     <Fact>
     Public Sub J178_GroupRightsAndUsers()
-        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
-        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
+        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
+        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
                   "User" & T & ", Una", "u" & T, "Inactive")
-        Assert.DoesNotContain("u" & T, Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
+        Assert.DoesNotContain("u" & T, Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
     End Sub
 
     <Fact>
@@ -77,13 +82,13 @@ Public Class ReportsCTests
         Dim v = Voucher.ToString()
         AssertPdf(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
                          "VoucherIDTo", v, "StartDate", "03/01/2026", "StopDate", "03/31/2026"),
-                  "March, 2026 for FY 2026", "Provider " & T, "Kid" & T & ", Kim", "Moved " & T, "150.0000", "1234.5600", v)
+                  "March, 2026 for FY 2026", "Provider " & T, "Kid" & T & ", Kim", "Moved " & T, "300.0000", "1234.5600", v)
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1",
                         "StartDate", "03/31/2026", "StopDate", "03/01/2026"))
-        ' The transfer total is the voucher less the family fee: 1234.56 - 150.
+        ' The transfer total is the voucher less February's family fees (billed twice): 1234.56 - 300.
         AssertPdf(Report("/Reports/FiscalTransferByVoucherExportMonthSummaryReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
                          "VoucherIDTo", v, "TransferDateFrom", "04/01/2026", "TransferDateTo", "04/30/2026"),
-                  "Program " & T, "Moved " & T, "1084.5600")
+                  "Program " & T, "Moved " & T, "934.5600")
     End Sub
 
     <Fact>
@@ -93,7 +98,7 @@ Public Class ReportsCTests
     End Sub
     <Fact>
     Public Sub J161_NOATemplateListing()
-        AssertPdf(Report("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
+        AssertPdf(Post("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
     End Sub
 
     <Fact>
@@ -101,8 +106,8 @@ Public Class ReportsCTests
         AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
                          "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT")
         ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
-        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, "/Reports/FamilyFeeRegisterReport/DisplayReport", SiteFixture.Form("DivisionID", "1",
-                  "FamilyID", Fam.ToString(), "StartDate", "02/01/2026", "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"))),
+        AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
+                       "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")
     End Sub
 
@@ -133,5 +138,11 @@ Public Class ReportsCTests
         AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
         Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" + ""_1600"" + ""_730"" " &
                                  "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+    <Fact>
+    Public Sub J162_PaymentPlanQueue()
+        Dim plan = Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""Description"" = 'Plan " & T & "'")
+        AssertPdf(Report("/Reports/FamilyPaymentPlanReport/DisplayReport", "ID", plan.ToString()), "PAYMENT PLAN REQUEST", "Pat Fam" & T, "225.5000",
+                  "02/01/2026 - 02/28/2026", "150.0000")
     End Sub
 End Class

@@ -348,6 +348,22 @@ LANGUAGE sql STABLE AS $$
     FROM k ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN "criSortBy" = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
 $$;
 
+-- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.
+CREATE OR REPLACE FUNCTION "rptcAgencyFooters"()
+RETURNS TABLE ("FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a1."Location", a1."Phone", a1."Address1" || ', ' || a1."City" || ', ' || a1."State" || ' ' || a1."ZipCode", a1."Website",
+           a2."Location", a2."Phone", a2."Address1" || ', ' || a2."City" || ', ' || a2."State" || ' ' || a2."ZipCode",
+           a5."Location", a5."Phone", a5."Address1" || ', ' || a5."City" || ', ' || a5."State" || ' ' || a5."ZipCode",
+           a6."Location", a6."Phone", a6."Address1" || ', ' || a6."City" || ', ' || a6."State" || ' ' || a6."ZipCode"
+    FROM (SELECT 1) x
+    LEFT JOIN "tblAgency" a1 ON a1."AgencyID" = 1 LEFT JOIN "tblAgency" a2 ON a2."AgencyID" = 2
+    LEFT JOIN "tblAgency" a5 ON a5."AgencyID" = 5 LEFT JOIN "tblAgency" a6 ON a6."AgencyID" = 6
+$$;
+
 -- Each family's fees paid in the range (applied cash receipts) for its tax certificate, with the agency's name and
 -- address. FamilyTermShow 1 keeps families terminated in [TermFrom, TermTo], 2 those not terminated, 0 all.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeTaxCertificateReport"("criFamilyID" integer DEFAULT 0, "criDivisionID" integer DEFAULT 0,
@@ -364,23 +380,43 @@ LANGUAGE sql STABLE AS $$
     SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
            nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
            trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode", f."PrimarySSN", f."SecondarySSN",
-           extract(year FROM "criStartDate")::int, sum(r."AppliedAmount"),
+           extract(year FROM "criStartDate")::int, (SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
+               AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date) t,
            a."AgencyName", a."FederalIDNumber", NULL::bytea,
-           a1."Location", a1."Phone", a1."Address1" || ', ' || a1."City" || ', ' || a1."State" || ' ' || a1."ZipCode", a1."Website",
-           a2."Location", a2."Phone", a2."Address1" || ', ' || a2."City" || ', ' || a2."State" || ' ' || a2."ZipCode",
-           a5."Location", a5."Phone", a5."Address1" || ', ' || a5."City" || ', ' || a5."State" || ' ' || a5."ZipCode",
-           a6."Location", a6."Phone", a6."Address1" || ', ' || a6."City" || ', ' || a6."State" || ' ' || a6."ZipCode"
+           af.*
     FROM "tblFamily" f
-    JOIN "tblCashReceiptResult" r ON r."FamilyID" = f."FamilyID"
     LEFT JOIN "tblAgency" a ON a."AgencyID" = (SELECT min("AgencyID") FROM "tblAgency")
-    LEFT JOIN "tblAgency" a1 ON a1."AgencyID" = 1 LEFT JOIN "tblAgency" a2 ON a2."AgencyID" = 2
-    LEFT JOIN "tblAgency" a5 ON a5."AgencyID" = 5 LEFT JOIN "tblAgency" a6 ON a6."AgencyID" = 6
-    WHERE r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
-      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+    CROSS JOIN "rptcAgencyFooters"() af
+    WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
       AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate"::date BETWEEN coalesce("criFamilyTermFrom", '-infinity')::date
                                                      AND coalesce("criFamilyTermTo", 'infinity')::date))
       AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
-    GROUP BY f."FamilyID", a."AgencyID", a1."AgencyID", a2."AgencyID", a5."AgencyID", a6."AgencyID"
-    HAVING sum(r."AppliedAmount") <> 0
+      AND EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
+                  AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date)
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName"
+$$;
+
+-- A queued payment plan: one row per invoice named in its InvoiceIDs list (the invoice's date, service dates and
+-- open fee amount), with the plan's family, total and text, and the agency footers.
+CREATE OR REPLACE FUNCTION "srptFamilyPaymentPlanQueue"("criPaymentPlanQueueID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "CreationDate" timestamp, "TotalAmount" numeric, "NOAText" text,
+               "InvoiceDate" timestamp, "ServiceDates" text, "Amount" numeric, "Image" bytea,
+               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT q."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", q."CreationDate", q."TotalAmount", q."Description",
+           i."InvoiceDate", to_char(i.s, 'MM/DD/YYYY') || ' - ' || to_char(i.e, 'MM/DD/YYYY'), i.amt, NULL::bytea,
+           af.*
+    FROM "tblFamilyPaymentPlanQueue" q
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    LEFT JOIN LATERAL (SELECT min(l."InvoiceDate") "InvoiceDate", min(l."StartDate") s, max(l."StopDate") e, sum(l."Total") amt
+                       FROM "tblARLedger" l
+                       WHERE l."InvoiceID"::text = ANY (string_to_array(replace(coalesce(q."InvoiceIDs", ''), ' ', ''), ','))
+                         AND NOT coalesce(l."Void", false)
+                       GROUP BY l."InvoiceID") i ON true
+    CROSS JOIN "rptcAgencyFooters"() af
+    WHERE q."PaymentPlanQueueID" = "criPaymentPlanQueueID"
+    ORDER BY i."InvoiceDate"
 $$;
