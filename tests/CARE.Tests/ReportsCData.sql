@@ -3,7 +3,8 @@
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices and an NOA template.
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, the family's
+-- income (size 3, 4321 from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -52,6 +53,15 @@ BEGIN
         "StartTime", "StopTime", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
     VALUES ((SELECT coalesce(max("ScheduleDetailID"), 0) + 1 FROM "tblScheduleDetail"), sch, pt, rt, prog, 8, 987.65,
         '1899-12-30 08:00', '1899-12-30 16:00', false, false, false, false, false, false, false, false);
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailDayID", "ScheduleDetailID", "DayID")
+    SELECT (SELECT coalesce(max("ScheduleDetailDayID"), 0) FROM "tlnkScheduleDetailDay") + d, (SELECT max("ScheduleDetailID") FROM "tblScheduleDetail"), d + 1
+    FROM generate_series(1, 5) d;
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size",
+        "IncomeTotal", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian")
+    VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), fam, 1, '2026-01-05', '2026-02-01', 3, 4321, 1, false, false, false);
+    INSERT INTO "tsysFamilyFee" ("FamilyFeeID", "FamilySize", "FamilyIncome", "EffectiveDate", "Percentile", "FTFee", "PTFee")
+    SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 3, 4000, '2025-07-01', 0, 12.34, 6.17
+    WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 3 AND "FamilyIncome" = 4000);
     INSERT INTO "tblFixedPayment" ("FixedPaymentID", "ChildID", "ProviderID", "ProgramID", "Description", "Amount", "StartDate", "StopDate", "Recurrence", "PaymentTypeID")
     VALUES ((SELECT coalesce(max("FixedPaymentID"), 0) + 1 FROM "tblFixedPayment"), kid, prov, prog, 'Fixed __T__', 321.45, '2026-01-01', '2026-06-30', 1, pt);
     INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",

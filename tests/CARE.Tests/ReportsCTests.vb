@@ -1,6 +1,7 @@
 Imports System.IO
 Imports System.Text
 Imports CAREData
+Imports OfficeOpenXml
 
 ''' <summary>
 ''' Report jobs J151–J180 over HTTP on the started site: each test posts a report's criteria form and reads its own
@@ -144,5 +145,20 @@ Public Class ReportsCTests
         Dim plan = Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""Description"" = 'Plan " & T & "'")
         AssertPdf(Report("/Reports/FamilyPaymentPlanReport/DisplayReport", "ID", plan.ToString()), "PAYMENT PLAN REQUEST", "Pat Fam" & T, "225.5000",
                   "02/01/2026 - 02/28/2026", "150.0000")
+    End Sub
+    <Fact>
+    Public Sub J151_FeeListingAndExport()
+        Dim criteria = {"DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "0", "FamilyStatusID", "0"}
+        ' Size 3 and 4321 of income fall on the schedule's row from 4000: 12.34 full time.
+        AssertPdf(Report("/Reports/FamilyFeeListingReport/DisplayReport", criteria.Concat({"ShowScheduleData", "true"}).ToArray()),
+                  "Pat Fam" & T, "$4,321.00", "$12.34", "Not billed", "Provider " & T, "P" & T)
+        ' Only the billed families: ours has no fee in January.
+        Assert.DoesNotContain("Pat Fam" & T, Report("/Reports/FamilyFeeListingReport/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026",
+                              "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "1", "FamilyStatusID", "0"))
+        Using book As New ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/FamilyFeeListingReport/ExportReport", SiteFixture.Form(criteria))))
+            Dim cells = book.Workbook.Worksheets.First().Cells.Select(Function(c) c.Text).ToList()
+            Assert.Contains("Pat Fam" & T, cells)
+            Assert.Contains("$12.34", cells)
+        End Using
     End Sub
 End Class

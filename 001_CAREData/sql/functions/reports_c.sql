@@ -420,3 +420,72 @@ LANGUAGE sql STABLE AS $$
     WHERE q."PaymentPlanQueueID" = "criPaymentPlanQueueID"
     ORDER BY i."InvoiceDate"
 $$;
+
+-- Family fee listing: each income/fee record whose effective date is in the range, with the family's size, income and
+-- the full- and part-time fees of the fee schedule (tsysFamilyFee) in force then for them, and each of the family's
+-- children's schedule lines in force on that date (program, hours, days, provider, classroom). BilledStatus true keeps
+-- the families billed a fee in the range; FamilyStatusID true those not terminated; ExcludeLOA leaves children on
+-- leave out; waived fees are left out unless IncludeWaivedFee.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeListing"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criBilledStatus" boolean DEFAULT false, "criFamilyStatusID" boolean DEFAULT false, "criShowActiveChildren" boolean DEFAULT false,
+    "criShowScheduleData" boolean DEFAULT false, "criShowCriteria" boolean DEFAULT false, "criExcludeLOA" boolean DEFAULT false,
+    "criIncludeWaivedFee" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "ParentName" text, "SpecialistsName" text, "EffectiveDate" timestamp, "FamilyFeeEffectiveDate" timestamp,
+               "IncomeTotal" numeric, "FamilySize" integer, "FamilyFeeType" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "BilledStatus" text, "FamilyCount" bigint, "ChildID" integer, "ChildName" text, "ScheduleID" integer, "StartDate" timestamp,
+               "StopDate" timestamp, "ProviderName" text, "ClassName" text, "PrimaryTeacher" text, "ProgramCode" text, "PaymentType" text,
+               "StartTime" timestamp, "StopTime" timestamp, "WeeklyHours" numeric, "Variable" boolean, "Sunday" boolean, "Monday" boolean,
+               "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "Cri_DivisionName" text, "Cri_SpecialistName" text, "Cri_ProviderName" text, "Cri_ClassroomName" text, "Cri_ProgramName" text,
+               "Cri_ProgramGroupName" text, "Cri_EffectiveDateFrom" timestamp, "Cri_EffectiveDateTo" timestamp, "Cri_BilledStatus" text,
+               "Cri_FamilyStatus" text, "Cri_ExcludeLOAChildren" text, "Cri_IncludeWaivedFee" text)
+LANGUAGE sql STABLE AS $$
+    WITH i AS (
+        SELECT h.*, f."PrimaryFirstName" || ' ' || f."PrimaryLastName" "ParentName",
+               EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."FamilyID" = f."FamilyID" AND NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL
+                       AND l."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')) billed,
+               (SELECT string_agg(sp."FirstName" || ' ' || sp."LastName", ', ') FROM "tlnkFamilySpecialist" fs
+                JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID" WHERE fs."FamilyID" = f."FamilyID") spec
+        FROM "tblFamilyIncomeFeeHistory" h JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+        WHERE h."EffectiveDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criIncludeWaivedFee", false) OR NOT (coalesce(h."WaiveFee", false) OR coalesce(f."WaiveFee", false)))
+          AND (NOT coalesce("criFamilyStatusID", false) OR f."TermDate" IS NULL OR f."TermDate" > h."EffectiveDate"))
+    SELECT i."FamilyID", i."ParentName", i.spec, i."EffectiveDate", i."FamilyFeeEffectiveDate", i."IncomeTotal", i."Size"::int,
+           i."FamilyFeeType"::int, ff."FTFee", ff."PTFee", CASE WHEN i.billed THEN 'Billed' ELSE 'Not billed' END,
+           count(*) OVER (PARTITION BY i."FamilyID"), c."ChildID", c."LastName" || ', ' || c."FirstName", s."ScheduleID", s."StartDate", s."StopDate",
+           pr."ProviderName", cl."ClassName", NULL::text, p."ProgramCode", pt."PaymentType", sd."StartTime", sd."StopTime", sd."WeeklyHours", sd."Variable",
+           d.d[1], d.d[2], d.d[3], d.d[4], d.d[5], d.d[6], d.d[7],
+           (SELECT x."Division" FROM "tlkpDivision" x WHERE x."DivisionID" = "criDivisionID"),
+           (SELECT x."FirstName" || ' ' || x."LastName" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = "criSpecialistID"),
+           (SELECT x."ProviderName" FROM "tblProvider" x WHERE x."ProviderID" = "criProviderID"),
+           (SELECT x."ClassName" FROM "tblClassroom" x WHERE x."ClassroomID" = "criClassroomID"),
+           (SELECT x."ProgramName" FROM "tblProgram" x WHERE x."ProgramID" = "criProgramID"),
+           (SELECT x."ProgramGroup" FROM "tlkpProgramGroup" x WHERE x."ProgramGroupID" = "criProgramGroupID"),
+           "criStartDate", "criStopDate", CASE WHEN "criBilledStatus" THEN 'Billed' ELSE 'All' END,
+           CASE WHEN "criFamilyStatusID" THEN 'Active' ELSE 'All' END, CASE WHEN "criExcludeLOA" THEN 'Yes' ELSE 'No' END,
+           CASE WHEN "criIncludeWaivedFee" THEN 'Yes' ELSE 'No' END
+    FROM i
+    JOIN "tblChild" c ON c."FamilyID" = i."FamilyID"
+    JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" AND s."StartDate" <= i."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= i."EffectiveDate"
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN LATERAL (SELECT array_agg(EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = sd."ScheduleDetailID"
+                                                AND dd."DayID" = k) ORDER BY k) d FROM generate_series(1, 7) k) d ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x
+                       WHERE x."FamilySize" = i."Size" AND x."FamilyIncome" <= coalesce(i."IncomeTotal", 0) AND x."EffectiveDate" <= i."EffectiveDate"
+                         AND (x."RateTypeID" IS NULL OR x."RateTypeID" = sd."RateTypeID")
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC, x."RateTypeID" NULLS LAST LIMIT 1) ff ON true
+    WHERE (NOT coalesce("criBilledStatus", false) OR i.billed)
+      AND (NOT coalesce("criShowActiveChildren", false) OR c."TermDate" IS NULL)
+      AND (NOT coalesce("criExcludeLOA", false) OR NOT coalesce(c."LOA", false))
+      AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID") AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+    ORDER BY i."ParentName", i."FamilyID", i."EffectiveDate", 14
+$$;

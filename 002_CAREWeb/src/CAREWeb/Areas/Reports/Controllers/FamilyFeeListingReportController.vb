@@ -128,6 +128,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             sqlParameters.Add(New SqlParameter("@criBilledStatus", Utilities.DefaultIfEmpty(Utilities.FixDataType(form("FamilyFeeBillingStatus"), DataType.Boolean), 0)))
             sqlAdditionalParameters.Add(New SqlParameter("_ShowActiveChildren", Utilities.GetCheckboxValue(form("ShowActiveChildren"))))
             sqlAdditionalParameters.Add(New SqlParameter("_ShowScheduleData", Utilities.GetCheckboxValue(form("ShowScheduleData"))))
+            sqlAdditionalParameters.Add(New SqlParameter("_ShowCriteria", Utilities.GetCheckboxValue(form("ShowCriteria"))))
 
             Report = New FamilyFeeListingReport
             CriteriaData = form
