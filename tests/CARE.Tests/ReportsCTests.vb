@@ -161,4 +161,13 @@ Public Class ReportsCTests
             Assert.Contains("$12.34", cells)
         End Using
     End Sub
+    <Fact>
+    Public Sub J163_RecertificationDue()
+        Dim criteria = {"DivisionID", "1", "StartDate", "12/01/2026", "StopDate", "12/31/2026", "SortBy", "1", "ChildTerminationStatus", "0",
+                        "AgencyOwnedCenter", "2", "Language", "2", "ShowChildren", "true", "ShowSchedules", "true", "ShowPrimarySpecialist", "1"}
+        ' Certified to December 31st; form status 0 asks for the families not terminated.
+        AssertPdf(Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "0"}).ToArray()),
+                  Fam & " - Fam" & T & ", Pat", Kid & " - Kid" & T & ", Kim", "Provider " & T)
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "1"}).ToArray()))
+    End Sub
 End Class

@@ -489,3 +489,62 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID") AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
     ORDER BY i."ParentName", i."FamilyID", i."EffectiveDate", 14
 $$;
+
+-- Families whose certification stops in the range, each with its children and their schedules in force at the stop
+-- date. FamilyTerm/ChildTerm: 1 the terminated, 2 those not terminated, 0 all; AgencyOwnedCenter 1 agency-owned
+-- centers, 0 the others, 2 all; Language 1 Spanish, 0 English, 2 all; RequireActiveSchedule keeps families with a
+-- schedule in force at the stop date. SortOption 2 sorts by the stop date, 3 by provider, else by family name.
+CREATE OR REPLACE FUNCTION "srptFamilyRecertification"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1,
+    "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2, "criLanguage" integer DEFAULT 2,
+    "criRequireActiveSchedule" boolean DEFAULT false, "criShowChildren" boolean DEFAULT false, "criShowSchedule" boolean DEFAULT false,
+    "criShowCriteria" boolean DEFAULT false, "criShowPrimarySpecialist" integer DEFAULT 1)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "CaseNumber" text, "PrimaryHomePhone" text, "Address1" text, "City" text,
+               "State" text, "ZipCode" text, "MailAddress1" text, "MailCity" text, "MailState" text, "MailZipCode" text,
+               "CertStartDate" timestamp, "CertStopDate" timestamp, "Status" text, "Spanish" text, "FamilyTerm" timestamp,
+               "PrimarySpecialistName" text, "ChildID" integer, "ChildName" text, "ChildTerm" timestamp, "ScheduleID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ProviderName" text, "ProgramName" text, "AgencyOwnedCenter" boolean,
+               "FamilyNameSort" text, "CertStopDateSort" timestamp, "ProviderNameSort" text,
+               "Cri_StartDate" timestamp, "Cri_StopDate" timestamp, "Cri_Division" text, "Cri_SpecialistName" text, "Cri_ProgramGroup" text,
+               "Cri_ProviderName" text, "Cri_FamilyTerm" text, "Cri_ChildTerm" text, "Cri_AgencyOwned" text, "Cri_Language" text,
+               "Cri_SortBy" text, "Cri_RequiredActiveSchedule" text, "Forms" text, "frptFamilyRecertification" text, "chkShowChildren" boolean)
+LANGUAGE sql STABLE AS $$
+    WITH fam AS (
+        SELECT f.* FROM "tblFamily" f
+        WHERE f."CertStopDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criFamilyTerm", 0) NOT IN (1, 2) OR (f."TermDate" IS NOT NULL) = ("criFamilyTerm" = 1))
+          AND (coalesce("criLanguage", 2) NOT IN (0, 1) OR coalesce(f."Spanish", false) = ("criLanguage" = 1))
+          AND (NOT coalesce("criRequireActiveSchedule", false) OR EXISTS (SELECT 1 FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+               WHERE c."FamilyID" = f."FamilyID" AND s."StartDate" <= f."CertStopDate" AND coalesce(s."StopDate", 'infinity') >= f."CertStopDate")))
+    SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."CaseNumber", f."PrimaryHomePhone", f."Address1", f."City",
+           f."State", f."ZipCode", f."MailAddress1", f."MailCity", f."MailState", f."MailZipCode", f."CertStartDate", f."CertStopDate",
+           CASE WHEN f."TermDate" IS NULL THEN 'Active' ELSE 'Terminated' END, CASE WHEN f."Spanish" THEN 'Yes' ELSE 'No' END, f."TermDate",
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           c."ChildID", c."LastName" || ', ' || c."FirstName", c."TermDate", s."ScheduleID", s."StartDate", s."StopDate", pr."ProviderName",
+           (SELECT p."ProgramName" FROM "tblScheduleDetail" sd JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID" WHERE sd."ScheduleID" = s."ScheduleID" LIMIT 1),
+           pr."AgencyOwnedCenter", upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."CertStopDate", upper(coalesce(pr."ProviderName", '')),
+           "criStartDate", "criStopDate", (SELECT x."Division" FROM "tlkpDivision" x WHERE x."DivisionID" = "criDivisionID"),
+           (SELECT x."FirstName" || ' ' || x."LastName" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = "criSpecialistID"),
+           (SELECT x."ProgramGroup" FROM "tlkpProgramGroup" x WHERE x."ProgramGroupID" = "criProgramGroupID"),
+           (SELECT x."ProviderName" FROM "tblProvider" x WHERE x."ProviderID" = "criProviderID"),
+           CASE "criFamilyTerm" WHEN 1 THEN 'Terminated' WHEN 2 THEN 'Active' ELSE 'All' END,
+           CASE "criChildTerm" WHEN 1 THEN 'Terminated' WHEN 2 THEN 'Active' ELSE 'All' END,
+           CASE "criAgencyOwnedCenter" WHEN 1 THEN 'Yes' WHEN 0 THEN 'No' ELSE 'All' END,
+           CASE "criLanguage" WHEN 1 THEN 'Spanish' WHEN 0 THEN 'English' ELSE 'All' END,
+           CASE "criSortOption" WHEN 2 THEN 'Certification stop date' WHEN 3 THEN 'Provider' ELSE 'Family name' END,
+           CASE WHEN "criRequireActiveSchedule" THEN 'Yes' ELSE 'No' END, NULL::text, NULL::text, "criShowChildren"
+    FROM fam f
+    LEFT JOIN "tblChild" c ON c."FamilyID" = f."FamilyID" AND (coalesce("criChildTerm", 0) NOT IN (1, 2) OR (c."TermDate" IS NOT NULL) = ("criChildTerm" = 1))
+    LEFT JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" AND s."StartDate" <= f."CertStopDate" AND coalesce(s."StopDate", 'infinity') >= f."CertStopDate"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+           WHERE sd."ScheduleID" = s."ScheduleID" AND p."ProgramGroupID" = "criProgramGroupID"))
+    ORDER BY CASE "criSortOption" WHEN 2 THEN to_char(f."CertStopDate", 'YYYYMMDD') WHEN 3 THEN upper(coalesce(pr."ProviderName", '')) ELSE '' END,
+             upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."FamilyID", 20
+$$;
