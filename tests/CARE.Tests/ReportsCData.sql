@@ -3,7 +3,7 @@
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, the family's
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, the family's
 -- income (size 3, 4321 from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
 DO $$
 DECLARE
@@ -83,6 +83,8 @@ BEGIN
         "NumberOfPayments", "Void", "InvoiceIDs", "EntryDate")
     VALUES ((SELECT coalesce(max("PaymentPlanQueueID"), 0) + 1 FROM "tblFamilyPaymentPlanQueue"), fam, '2026-04-01', '2026-04-01', 'Plan __T__', 225.5,
         3, false, (700000 + ar) || ',' || (700001 + ar), now());
+    INSERT INTO "tlkpIntakeTransactionType" ("IntakeTransactionTypeID", "IntakeTransactionType", "IntakeTransactionTypeCode")
+    VALUES ((SELECT coalesce(max("IntakeTransactionTypeID"), 0) + 1 FROM "tlkpIntakeTransactionType"), 'Intake __T__', 'I');
     INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
         "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
         "ReqRcpt", "ReqChange", "Checklist")

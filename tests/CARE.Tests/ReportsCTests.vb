@@ -170,4 +170,14 @@ Public Class ReportsCTests
                   Fam & " - Fam" & T & ", Pat", Kid & " - Kid" & T & ", Kim", "Provider " & T)
         Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "1"}).ToArray()))
     End Sub
+    <Fact>
+    Public Sub J159_FamilyIntake()
+        Dim type = Sql("SELECT ""IntakeTransactionTypeID"" FROM ""tlkpIntakeTransactionType"" WHERE ""IntakeTransactionType"" = 'Intake " & T & "'")
+        Assert.Contains("Intake " & T, Site.GetPage("/Reports/FamilyIntakeReport/Criteria/" & Fam))
+        ' Born March 1st 2022: four on the intake date, three the day before.
+        Dim file = Post("/Reports/FamilyIntakeReport/DisplayReport", "FamilyID", Fam.ToString(), "ProviderID", Prov.ToString(), "TransactionTypeID", type.ToString(),
+                        "IntakeDate", "03/01/2026", "AuthorizationDueDate", "03/15/2026")
+        AssertPdf(file, "Intake " & T, "Pat Fam" & T, "Provider " & T, "Kim Kid" & T, "4")
+        Assert.Equal(3, Sql("SELECT ""ChildAge"" FROM ""srptFamilyIntake""(" & Prov & ", " & Fam & ", 0, false, false, '2026-02-28')"))
+    End Sub
 End Class

@@ -548,3 +548,41 @@ LANGUAGE sql STABLE AS $$
     ORDER BY CASE "criSortOption" WHEN 2 THEN to_char(f."CertStopDate", 'YYYYMMDD') WHEN 3 THEN upper(coalesce(pr."ProviderName", '')) ELSE '' END,
              upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."FamilyID", 20
 $$;
+
+-- The intake form of a family at a provider: one row per child of the family (numbered, two to a section), with the
+-- parents, the primary specialist, the provider and its type, and the intake's values as given on the criteria
+-- (transaction type, Trustline pending, Cal-Learn case, intake and authorization due dates). ChildAge is in whole years.
+CREATE OR REPLACE FUNCTION "srptFamilyIntake"("criProviderID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criIntakeTransactionTypeID" integer DEFAULT 0, "criTrustlinePending" boolean DEFAULT false, "criCalLearnCase" boolean DEFAULT false,
+    "criIntakeDate" timestamp DEFAULT NULL, "criAuthorizationDueDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "CaseNumber" text, "PrimaryFirstName" text, "PrimaryLastName" text, "PrimaryPID" text,
+               "PrimaryActivity" text, "SecondaryFirstName" text, "SecondaryLastName" text, "SecondaryPID" text, "SecondaryActivity" text,
+               "NativeLanguageCode" text, "GAINNumber" text, "MCCRAddDate" timestamp, "CashAidTermDate" timestamp,
+               "SpecialistFirstName" text, "SpecialistLastName" text, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ExemptCenter" text, "LicensedCenter" text, "ChildNumber" integer, "SectionNumber" integer, "ChildID" integer,
+               "ChildFirstName" text, "ChildLastName" text, "ChildDOB" timestamp, "ChildAge" integer, "GEARSCID" text,
+               "IntakeTransactionType" text, "TrustlinePending" text, "CalLearnCaseYes" text, "CalLearnCaseNo" text,
+               "IntakeDate" timestamp, "AuthorizationDueDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."CaseNumber", f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryGEARSClientID",
+           CASE WHEN f."ActivityP" THEN 'Yes' ELSE 'No' END, f."SecondaryFirstName", f."SecondaryLastName", f."SecondaryGEARSClientID",
+           CASE WHEN f."ActivityS" THEN 'Yes' ELSE 'No' END, nl."NativeLanguageCode", f."CalWORKsID", f."FirstServedDate", f."CashAidTermDate",
+           sp."FirstName", sp."LastName", pr."ProviderID", pr."ProviderName", pt."ProviderType",
+           CASE WHEN pt."ProviderTypeExempt" THEN 'X' ELSE '' END, CASE WHEN NOT coalesce(pt."ProviderTypeExempt", true) THEN 'X' ELSE '' END,
+           (row_number() OVER w)::int, ((row_number() OVER w + 1) / 2)::int, c."ChildID", c."FirstName", c."LastName", c."BirthDate",
+           extract(year FROM age(coalesce("criIntakeDate", current_date), c."BirthDate"))::int, c."GEARSClientID",
+           (SELECT t."IntakeTransactionType" FROM "tlkpIntakeTransactionType" t WHERE t."IntakeTransactionTypeID" = "criIntakeTransactionTypeID"),
+           CASE WHEN "criTrustlinePending" THEN 'X' ELSE '' END, CASE WHEN "criCalLearnCase" THEN 'X' ELSE '' END,
+           CASE WHEN "criCalLearnCase" THEN '' ELSE 'X' END, "criIntakeDate", "criAuthorizationDueDate"
+    FROM "tblFamily" f
+    JOIN "tblChild" c ON c."FamilyID" = f."FamilyID" AND c."TermDate" IS NULL
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = "criProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = pr."ProviderTypeID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = f."PrimaryNativeLanguageID"
+    LEFT JOIN LATERAL (SELECT s."FirstName", s."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" s ON s."SpecialistID" = fs."SpecialistID"
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE f."FamilyID" = "criFamilyID"
+      AND (coalesce("criProviderID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" AND s."ProviderID" = "criProviderID"))
+    WINDOW w AS (ORDER BY c."BirthDate", c."ChildID")
+    ORDER BY c."BirthDate", c."ChildID"
+$$;
