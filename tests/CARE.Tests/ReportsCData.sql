@@ -3,7 +3,8 @@
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, the family's
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for size 3 (free under 4000,
+-- reduced to 4999.99, base above), the family's
 -- income (size 3, 4321 from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
 DO $$
 DECLARE
@@ -85,6 +86,12 @@ BEGIN
         3, false, (700000 + ar) || ',' || (700001 + ar), now());
     INSERT INTO "tlkpIntakeTransactionType" ("IntakeTransactionTypeID", "IntakeTransactionType", "IntakeTransactionTypeCode")
     VALUES ((SELECT coalesce(max("IntakeTransactionTypeID"), 0) + 1 FROM "tlkpIntakeTransactionType"), 'Intake __T__', 'I');
+    INSERT INTO "tlkpFoodProgramEligibilityStatus" ("FoodProgramEligibilityStatusID", "FoodProgramEligibilityStatus", "FoodProgramEligibilityStatusCode")
+    SELECT 900 + i, (ARRAY['Free', 'Reduced', 'Base'])[i], (ARRAY['F', 'R', 'B'])[i] FROM generate_series(1, 3) i
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibilityStatus" WHERE "FoodProgramEligibilityStatusID" = 901);
+    INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
+    SELECT 900 + i, '2025-07-01', 3, (ARRAY[0, 4000, 5000])[i], (ARRAY[3999.99, 4999.99, NULL])[i], 900 + i FROM generate_series(1, 3) i
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibility" WHERE "FoodProgramEligibilityID" = 901);
     INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
         "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
         "ReqRcpt", "ReqChange", "Checklist")

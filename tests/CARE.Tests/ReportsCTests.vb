@@ -180,4 +180,17 @@ Public Class ReportsCTests
         AssertPdf(file, "Intake " & T, "Pat Fam" & T, "Provider " & T, "Kim Kid" & T, "4")
         Assert.Equal(3, Sql("SELECT ""ChildAge"" FROM ""srptFamilyIntake""(" & Prov & ", " & Fam & ", 0, false, false, '2026-02-28')"))
     End Sub
+    <Fact>
+    Public Sub J176_FoodProgramEligibilityAndHeader()
+        Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3", "AgencyOwnedCenter", "1", "SortBy", "1",
+                        "AgencyName_Report", "Sponsor " & T}
+        ' The family is on cash aid: categorically free.
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
+        ' Off cash aid, 4321 for three falls in the reduced band.
+        Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam)
+        Assert.Equal(1, Sql("SELECT ""Reduced"" FROM ""srptFoodProgramEligibility""(1, " & Prov & ", 0, '2026-03-01', '2026-03-31', 1, 1, 1)"))
+        Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
+        Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
+    End Sub
 End Class

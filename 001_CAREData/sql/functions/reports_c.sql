@@ -586,3 +586,73 @@ LANGUAGE sql STABLE AS $$
     WINDOW w AS (ORDER BY c."BirthDate", c."ChildID")
     ORDER BY c."BirthDate", c."ChildID"
 $$;
+
+-- Food program eligibility for the month: each child scheduled then in a classroom (not excluded from the food
+-- program), with the family's food program size and income from its latest income record by the month's end and
+-- the eligibility band (tlkpFoodProgramEligibility in force then) they fall in: Free, Reduced or Base by the status
+-- code F/R/B; families on cash aid and foster children are categorically free. Races as 1/0 from the child's races.
+-- ChildCareCenter 1 keeps agency-owned centers; SortBy 1 sorts by child name within the classroom, else by child ID.
+CREATE OR REPLACE FUNCTION "srptFoodProgramEligibility"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criChildCareCenter" integer DEFAULT 1, "criReportFormat" integer DEFAULT 2, "criSortBy" integer DEFAULT 2)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "ChildID" integer, "FirstName" text,
+               "LastName" text, "FirstEnrolled" timestamp, "FirstServedDate" timestamp, "FoodProgramCertDate" timestamp, "TrasnferDate" timestamp,
+               "BeginDate" timestamp, "EndDate" timestamp, "EligibilityStatus" text, "Free" integer, "Reduced" integer, "Base" integer,
+               "CategoricalFree" integer, "SubsidizedCare" integer, "FosterChild" integer, "Indian" integer, "Asian" integer, "Black" integer,
+               "Hawaiian" integer, "Caucasian" integer, "ReportTotal" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT DISTINCT ON (c."ChildID", s."ClassroomID") s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", c."ChildID", c."FirstName",
+               c."LastName", c."FirstEnrolled", f."FirstServedDate", f."OnAid", coalesce(c."FosterChild", false) foster, f."FamilyID"
+        FROM "tblSchedule" s
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+          AND NOT coalesce(c."ExcludeFromFoodProgram", false) AND NOT coalesce(f."ExcludeFromFoodProgram", false)
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")),
+    e AS (
+        SELECT k.*, h."FoodProgramCertDate" cert,
+               CASE WHEN k."OnAid" OR k.foster THEN 'F' ELSE trim(st."FoodProgramEligibilityStatusCode") END code,
+               CASE WHEN k."OnAid" OR k.foster THEN 'Free' ELSE st."FoodProgramEligibilityStatus" END status
+        FROM k
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = k."FamilyID" AND h."EffectiveDate" <= "criStopDate"
+                           ORDER BY h."EffectiveDate" DESC LIMIT 1) h ON true
+        LEFT JOIN LATERAL (SELECT x."FoodProgramEligibilityStatusID" FROM "tlkpFoodProgramEligibility" x
+                           WHERE x."FamilySize" = coalesce(h."FoodProgramSize", h."Size") AND x."EffectiveDate" <= "criStopDate"
+                             AND coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) BETWEEN x."IncomeStart" AND coalesce(x."IncomeStop", 'infinity')
+                             AND NOT coalesce(h."WaiveFoodProgramEligibility", false)
+                           ORDER BY x."EffectiveDate" DESC LIMIT 1) b ON true
+        LEFT JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = b."FoodProgramEligibilityStatusID")
+    SELECT e."ProviderID", e."ProviderName", e."ClassroomID", e."ClassName", e."ChildID", e."FirstName", e."LastName", e."FirstEnrolled",
+           e."FirstServedDate", e.cert, NULL::timestamp, "criStartDate", "criStopDate", e.status,
+           (e.code = 'F')::int, (e.code = 'R')::int, (e.code = 'B')::int, (e."OnAid" OR e.foster)::int, 1, e.foster::int,
+           r.x[1], r.x[2], r.x[3], r.x[4], r.x[5], count(*) OVER ()
+    FROM e
+    LEFT JOIN LATERAL (SELECT ARRAY[bool_or(rc."Race" ILIKE '%indian%')::int, bool_or(rc."Race" ILIKE '%asian%')::int,
+                                    bool_or(rc."Race" ILIKE '%black%')::int, bool_or(rc."Race" ILIKE '%hawaiian%')::int,
+                                    bool_or(rc."Race" ILIKE '%white%' OR rc."Race" ILIKE '%caucasian%')::int] x
+                       FROM "tlnkChildRace" cr JOIN "tlkpRace" rc ON rc."RaceID" = cr."RaceID" WHERE cr."ChildID" = e."ChildID") r ON true
+    ORDER BY e."ProviderName", e."ClassName", CASE WHEN "criSortBy" = 1 THEN e."LastName" || ', ' || e."FirstName" ELSE lpad(e."ChildID"::text, 10, '0') END
+$$;
+
+-- The food program eligibility report's editable header: the sponsoring agency's name, kept as an option.
+CREATE OR REPLACE FUNCTION "spFoodProgramEligibility_RetrieveHeaderData"()
+RETURNS TABLE ("AgencyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT o."OptionValue" FROM "tlkpOption" o WHERE o."OptionName" = 'FoodProgramEligibilityAgencyName' ORDER BY o."OptionID" LIMIT 1), '')
+$$;
+
+CREATE OR REPLACE FUNCTION "spFoodProgramEligibility_ModifyHeaderData"("criAgencyName" text DEFAULT '')
+RETURNS TABLE ("AgencyName" text)
+LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE "tlkpOption" SET "OptionValue" = "criAgencyName" WHERE "OptionName" = 'FoodProgramEligibilityAgencyName';
+    IF NOT FOUND THEN
+        INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+        SELECT coalesce(max("OptionID"), 0) + 1, 'FoodProgramEligibilityAgencyName', "criAgencyName" FROM "tlkpOption";
+    END IF;
+    RETURN QUERY SELECT "criAgencyName";
+END $$;
