@@ -1,0 +1,352 @@
+-- CARE report procedures as PostgreSQL functions (report jobs J181–J212: initial sheet, LIC-9040, meal count, monthly
+-- attendance billing, outstanding invoices, payment export log / GEARS / summary / validation, personal rights,
+-- provider count, enrollment count, listing by program, log notes, non-operational days, direct deposit).
+-- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one; IDs are
+-- double precision, since some controllers send doubles. AgencyOwnedCenter 1 agency-owned centers, 0 the others,
+-- anything else all.
+
+-- Each child's schedules that overlap [s, e], with the child, family, provider and classroom.
+CREATE OR REPLACE FUNCTION "rptdSchedules"(s timestamp, e timestamp, div double precision, prov double precision,
+    cls double precision, aoc double precision DEFAULT 2, kid double precision DEFAULT 0, fam double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ClassroomID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ChildName" text, "ParentName" text, "ProviderName" text, "ClassName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT sc."ScheduleID", sc."ChildID", c."FamilyID", sc."ProviderID", sc."ClassroomID", sc."StartDate", sc."StopDate",
+           c."LastName" || ', ' || c."FirstName", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", p."ProviderName", cl."ClassName"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = sc."ClassroomID"
+    WHERE (s IS NULL OR coalesce(sc."StopDate", s) >= s) AND (e IS NULL OR sc."StartDate" <= e)
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(prov, 0) = 0 OR sc."ProviderID" = prov)
+      AND (coalesce(cls, 0) = 0 OR sc."ClassroomID" = cls)
+      AND (coalesce(kid, 0) = 0 OR sc."ChildID" = kid)
+      AND (coalesce(fam, 0) = 0 OR c."FamilyID" = fam)
+      AND (coalesce(aoc, 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = (aoc = 1))
+$$;
+
+-- Initial sheet: each classroom's children for each business week (Monday to Friday) of the dates.
+CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortChild" double precision DEFAULT 0)
+RETURNS TABLE ("Semester" text, "SemesterYear" integer, "ChildName" text, "ParentName" text, "ClassName" text,
+               "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp, "ProviderName" text, "ClassroomID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN extract(month FROM w) <= 6 THEN 'Spring' ELSE 'Fall' END, extract(year FROM w)::int, x."ChildName", x."ParentName",
+           x."ClassName", w, w + interval '4 days', x."ProviderName", x."ClassroomID"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criAgencyOwnedCenter") x
+    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
+    WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
+    ORDER BY x."ProviderName", x."ClassName", w, CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
+$$;
+
+-- Meal count sheet: the same weeks, one row a child, with its status for the week.
+CREATE OR REPLACE FUNCTION "srptMealCount"("criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildStatus" text, "ChildID" integer, "ChildName" text, "ProviderID" integer, "WeekStart" timestamp,
+               "ProviderName" text, "ClassName" text, "ClassroomID" integer, "WeekStop" timestamp, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN x."StartDate" > w THEN 'New' WHEN x."StopDate" < w + interval '4 days' THEN 'Leaving' ELSE 'Enrolled' END,
+           x."ChildID", x."ChildName", x."ProviderID", w, x."ProviderName", x."ClassName", x."ClassroomID", w + interval '4 days', NULL::bytea
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criAgencyOwnedCenter") x
+    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
+    WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
+    ORDER BY x."ProviderName", x."ClassName", w, x."ChildName"
+$$;
+
+-- LIC-9040 facility roster: the children enrolled in the dates, with their physician and parents.
+CREATE OR REPLACE FUNCTION "srptLIC9040Report"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("TermDate" timestamp, "FirstEnrolled" timestamp, "PhysicianName" text, "PhysicianPhoneNumber" text, "ProviderID" integer,
+               "License" text, "ProviderName" text, "Date" timestamp, "LastName" text, "FirstName" text, "BirthDate" timestamp,
+               "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "PrimaryLastName" text,
+               "PrimaryFirstName" text, "SecondaryFirstName" text, "SecondaryLastName" text, "PrimaryHomePhone" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT c."TermDate", c."FirstEnrolled", c."PhysicianName", c."PhysicianPhoneNumber", p."ProviderID",
+           coalesce(p."LicenseNoPreSchool", p."LicenseNoInfant", p."LicenseNoSchool", p."LicenseNoFCC"), p."ProviderName", "criStopDate",
+           c."LastName", c."FirstName", c."BirthDate", f."Address1", f."Address2", f."City", f."State", f."ZipCode", f."PrimaryLastName",
+           f."PrimaryFirstName", f."SecondaryFirstName", f."SecondaryLastName", f."PrimaryHomePhone"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", 0, "criAgencyOwnedCenter") x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY p."ProviderName", c."LastName", c."FirstName"
+$$;
+
+-- Personal rights forms: one a child scheduled in the dates, with its provider's address.
+CREATE OR REPLACE FUNCTION "srptPersonalRights"("criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ProviderAddress" text, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderName", concat_ws(', ', p."Address1", p."City", p."State" || ' ' || p."ZipCode"),
+           c."FirstName" || ' ' || c."LastName"
+    FROM "rptdSchedules"("criScheduleDateFrom", "criScheduleDateTo", "criDivisionID", "criProviderID", 0, "criAgencyOwnedCenter",
+                         "criChildID", "criFamilyID") x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1, 3
+$$;
+
+-- Monthly attendance billing: each attendance of the dates (time in and out of its details), with the child's
+-- days and hours in the month.
+CREATE OR REPLACE FUNCTION "srptMonthlyAttendanceBilling"("criDivisionID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("CalendarDay" integer, "TimeIn" text, "TimeOut" text, "TotalDailyHours" numeric, "ChildID" integer, "Classroom" text,
+               "MonthOf" text, "ChildName" text, "TotalDays" bigint, "TotalMonthlyHours" numeric, "ClassroomID" integer,
+               "YearPart" integer, "MonthPart" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT extract(day FROM a."AttendanceDate")::int,
+           (SELECT to_char(min(d."TimeIn"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
+           (SELECT to_char(max(d."TimeOut"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
+           a."TotalHours", a."ChildID", cl."ClassName", trim(to_char(a."AttendanceDate", 'Month')) || ' ' || extract(year FROM a."AttendanceDate"),
+           c."LastName" || ', ' || c."FirstName",
+           count(*) OVER m, sum(a."TotalHours") OVER m, a."ClassroomID",
+           extract(year FROM a."AttendanceDate")::int, extract(month FROM a."AttendanceDate")::int
+    FROM "tblAttendance" a
+    JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = a."ClassroomID"
+    WHERE a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR a."ClassroomID" = "criClassroomID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
+    WINDOW m AS (PARTITION BY a."ChildID", a."ClassroomID", date_trunc('month', a."AttendanceDate"))
+    ORDER BY c."LastName", c."FirstName", a."AttendanceDate"
+$$;
+
+-- Outstanding invoices: each month of the dates in which a child was scheduled with a provider and no payment
+-- (tblAPLedger, not void) covers it; the amount outstanding is the month's full-time rates of the schedule.
+CREATE OR REPLACE FUNCTION "srptOutstandingInvoices"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ProviderID" integer, "ProviderName" text, "ServiceMonth" text, "Total" numeric,
+               "ProviderEmail" text, "ProviderPhone" text, "FamilyID" integer, "PrimaryLastName" text, "PrimaryFirstName" text,
+               "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ScheduleID", x."ChildID", x."ProviderID", x."ProviderName", to_char(m, 'MM/YYYY'),
+           (SELECT coalesce(sum(sd."FullTimeRate"), 0) FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID"), p."Email", p."Phone",
+           x."FamilyID", f."PrimaryLastName", f."PrimaryFirstName", c."FirstName", c."LastName"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", 0) x
+    CROSS JOIN generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    WHERE x."StartDate" < m + interval '1 month' AND coalesce(x."StopDate", m) >= m
+      AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" AND sd."ProgramID" = "criProgramID"))
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ScheduleID" = x."ScheduleID" AND NOT l."Void"
+                      AND l."StartDate" < m + interval '1 month' AND l."StopDate" >= m)
+    ORDER BY x."ProviderName", m, c."LastName"
+$$;
+
+-- The provider payments (current ledger, or the archive for DataSource 2).
+CREATE OR REPLACE FUNCTION "rptdLedger"(src double precision DEFAULT 1)
+RETURNS SETOF "tblAPLedger" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "tblAPLedger" WHERE coalesce(src, 1) <> 2
+    UNION ALL
+    SELECT *
+    FROM "tarcAPLedger" WHERE src = 2
+$$;
+
+-- Payment export log: the payments exported in the dates, a row a voucher and child.
+CREATE OR REPLACE FUNCTION "srptPaymentExportLog"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1)
+RETURNS TABLE ("VoucherID" integer, "BatchID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+               "Total" numeric, "ExportDate" timestamp, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT l."VoucherID", l."BatchID", l."ChildID", c."LastName" || ', ' || c."FirstName", l."ProviderID", p."ProviderName",
+           sum(l."Total"), l."ExportDate", min(l."StartDate"), max(l."StopDate")
+    FROM "rptdLedger"("criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE l."Exported" AND NOT l."Void" AND l."ExportDate"::date BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+    GROUP BY l."VoucherID", l."BatchID", l."ChildID", c."LastName", c."FirstName", l."ProviderID", p."ProviderName", l."ExportDate"
+    ORDER BY l."ExportDate", l."VoucherID"
+$$;
+
+-- Payments into GEARS: each child's payments of the ledger dates and batches, with the family's case number, the
+-- child's GEARS client ID, the schedule's start (authorization) and the provider's GAIN number.
+CREATE OR REPLACE FUNCTION "srptPaymentsIntoGEARS"("criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0)
+RETURNS TABLE ("CaseNumber" text, "CID" text, "AuthorizationDate" timestamp, "PaymentDate" timestamp, "AmountPerChild" numeric,
+               "GAINNumber" text, "ChildID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "BatchNumber" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT f."CaseNumber", c."GEARSClientID", min(sc."StartDate"), coalesce(l."IssueDate", l."LedgerDate"), sum(l."Total"),
+           (SELECT g."GAINNumber" FROM "tblProviderGAIN" g WHERE g."ProviderID" = l."ProviderID" ORDER BY g."ProviderGAINID" LIMIT 1),
+           l."ChildID", l."ProviderID", min(l."StartDate"), max(l."StopDate"), l."BatchID"
+    FROM "tblAPLedger" l
+    JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = l."ScheduleID"
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce("criLedgerStartDate", '-infinity') AND coalesce("criLedgerStopDate", 'infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criBatchIDStart", 0) = 0 OR l."BatchID" >= "criBatchIDStart")
+      AND (coalesce("criBatchIDStop", 0) = 0 OR l."BatchID" <= "criBatchIDStop")
+    GROUP BY f."CaseNumber", c."GEARSClientID", coalesce(l."IssueDate", l."LedgerDate"), l."ChildID", l."ProviderID", l."BatchID"
+    ORDER BY f."CaseNumber", l."ChildID"
+$$;
+
+-- Payment summary: a row a family and month of the ledger dates: the children paid for and the total, the
+-- family's fees of the month, and of them the infants (under 2 at the service start) and school-age children
+-- (6 and over) with their totals.
+CREATE OR REPLACE FUNCTION "srptPaymentSummary"("criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1, "criProgramID" double precision DEFAULT 0)
+RETURNS TABLE ("ParentName" text, "SSN" text, "ChildCount" bigint, "Total" numeric, "MonthName" text, "FamilyFee" numeric,
+               "ProgramID" integer, "ProgramName" text, "LedgerStartDate" timestamp, "LedgerStopDate" timestamp,
+               "DistinctFamilyCount" bigint, "Infant" bigint, "InfantTotal" numeric, "SchoolAge" bigint, "SchoolTotal" numeric,
+               "DistinctInfantCount" bigint, "DistinctSchoolAgeCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, age(l."StartDate", c."BirthDate") < interval '2 years' infant, age(l."StartDate", c."BirthDate") >= interval '6 years' school,
+               date_trunc('month', l."StartDate") m
+        FROM "rptdLedger"("criDataSource") l
+        JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce("criLedgerStartDate", '-infinity') AND coalesce("criLedgerStopDate", 'infinity')
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID"))
+    SELECT f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."PrimarySSN", count(DISTINCT l."ChildID"), sum(l."Total"),
+           trim(to_char(l.m, 'Month')) || ' ' || extract(year FROM l.m),
+           (SELECT coalesce(sum(a."Total"), 0) FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
+            WHERE a."FamilyID" = l."FamilyID" AND a."ProgramID" = l."ProgramID" AND t."TransactionTypeCode" = 'F' AND NOT a."Void"
+              AND date_trunc('month', a."StartDate") = l.m),
+           l."ProgramID", pr."ProgramName", "criLedgerStartDate", "criLedgerStopDate",
+           (SELECT count(DISTINCT y."FamilyID") FROM l y WHERE y."ProgramID" = l."ProgramID"),
+           count(DISTINCT l."ChildID") FILTER (WHERE l.infant), coalesce(sum(l."Total") FILTER (WHERE l.infant), 0),
+           count(DISTINCT l."ChildID") FILTER (WHERE l.school), coalesce(sum(l."Total") FILTER (WHERE l.school), 0),
+           (SELECT count(DISTINCT y."ChildID") FROM l y WHERE y."ProgramID" = l."ProgramID" AND y.infant),
+           (SELECT count(DISTINCT y."ChildID") FROM l y WHERE y."ProgramID" = l."ProgramID" AND y.school)
+    FROM l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
+    GROUP BY f."PrimaryLastName", f."PrimaryFirstName", f."PrimarySSN", l."FamilyID", l.m, l."ProgramID", pr."ProgramName"
+    ORDER BY pr."ProgramName", l.m, 1
+$$;
+
+-- Payment validation: each voucher's payment for a child set against what its rate and units calculate to
+-- (Rate × Units of its lines), where the change is at least the excess percentage.
+CREATE OR REPLACE FUNCTION "srptPaymentCalculation"("criDivisionID" double precision DEFAULT 0, "criBatchIDStart" double precision DEFAULT 0,
+    "criBatchIDStop" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criVoucherStartDate" timestamp DEFAULT NULL, "criVoucherStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criExcessPercentage" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "PaymentAmount" numeric, "VoucherID" integer, "VoucherDate" timestamp, "CalculatedAmount" numeric,
+               "PercentChange" numeric, "StartDate" timestamp, "StopDate" timestamp, "UserName" text, "ProviderID" integer,
+               "FamilyID" integer, "Payee" text, "ProviderName" text, "ProviderAPID" text, "LastName" text, "FirstName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (
+        SELECT l."ChildID", sum(l."Total") pay, l."VoucherID", l."LedgerDate", sum(round(l."Rate" * l."Units", 2)) calc,
+               round(100 * (sum(l."Total") - sum(round(l."Rate" * l."Units", 2))) / nullif(sum(round(l."Rate" * l."Units", 2)), 0), 2) pct,
+               min(l."StartDate"), max(l."StopDate"), u."FirstName" || ' ' || u."LastName", l."ProviderID", l."FamilyID", p."PayeeName",
+               p."ProviderName", p."ProviderAPID", c."LastName", c."FirstName"
+        FROM "tblAPLedger" l
+        JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+        LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+        WHERE NOT l."Void"
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criBatchIDStart", 0) = 0 OR l."BatchID" >= "criBatchIDStart")
+          AND (coalesce("criBatchIDStop", 0) = 0 OR l."BatchID" <= "criBatchIDStop")
+          AND ("criStartDate" IS NULL OR l."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR l."StartDate" <= "criStopDate")
+          AND l."LedgerDate"::date BETWEEN coalesce("criVoucherStartDate", '-infinity') AND coalesce("criVoucherStopDate", 'infinity')
+          AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criUserID", 0) = 0 OR l."UserID" = "criUserID")
+        GROUP BY l."ChildID", l."VoucherID", l."LedgerDate", u."FirstName", u."LastName", l."ProviderID", l."FamilyID", p."PayeeName",
+                 p."ProviderName", p."ProviderAPID", c."LastName", c."FirstName") x
+    WHERE abs(coalesce(x.pct, 100)) >= coalesce("criExcessPercentage", 0)
+    ORDER BY x."ProviderName", x."VoucherID"
+$$;
+
+-- Provider listing by program: the children each provider served in a program over the dates.
+CREATE OR REPLACE FUNCTION "srptProviderListingByProgram"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text, "FamilyID" integer, "FamilyName" text,
+               "StartDate" timestamp, "StopDate" timestamp, "ProgramID" integer, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT x."ProviderID", x."ProviderName", x."ChildID", x."ChildName", x."FamilyID", x."ParentName", x."StartDate", x."StopDate",
+           pr."ProgramID", pr."ProgramName"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", 0, 0) x
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = x."ScheduleID"
+    JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+    WHERE (coalesce("criProgramID", 0) = 0 OR pr."ProgramID" = "criProgramID")
+      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = pr."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+    ORDER BY pr."ProgramName", x."ProviderName", x."ChildName"
+$$;
+
+-- Provider log notes of the dates, with who wrote and changed them.
+CREATE OR REPLACE FUNCTION "srptProviderLogNotes"("criProviderID" double precision DEFAULT 0, "criLogStartDate" timestamp DEFAULT NULL,
+    "criLogStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "LogDate" timestamp, "LogNotes" text, "EntryDate" timestamp, "UpdateDate" timestamp,
+               "providerNoteType" text, "EntryUserFirstName" text, "EntryUserLastName" text, "UpdateUserFirstName" text, "UpdateUserLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", l."ProviderID", l."LogDate", l."LogNotes", l."EntryDate", l."UpdateDate", t."providerNoteType",
+           eu."FirstName", eu."LastName", uu."FirstName", uu."LastName"
+    FROM "tlnkProviderLog" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tlkpproviderNoteType" t ON t."providerNoteTypeID" = l."ProviderNoteTypeID"
+    LEFT JOIN "tlkpUser" eu ON eu."UserID" = l."EntryUserID"
+    LEFT JOIN "tlkpUser" uu ON uu."UserID" = l."UpdateUserID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+      AND l."LogDate"::date BETWEEN coalesce("criLogStartDate", '-infinity') AND coalesce("criLogStopDate", 'infinity')
+    ORDER BY p."ProviderName", l."LogDate"
+$$;
+
+-- Provider non-operational days of the dates, with the classrooms they close (all when none), the count a provider
+-- and in all.
+CREATE OR REPLACE FUNCTION "srptProviderNonOpDays"("criProviderID" double precision DEFAULT 0, "criTypeID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criClassroomID" double precision DEFAULT 0,
+    "criDivisionID" double precision DEFAULT 0, "criProviderSpecialistID" double precision DEFAULT 0, "criPaymentTechnicianID" double precision DEFAULT 0)
+RETURNS TABLE ("Reimbursed" text, "Reimbursable" text, "NonOperationalDate" timestamp, "Description" text, "NonOperationalPay" boolean,
+               "Classrooms" text, "NonOperationalDayReimbursed" boolean, "NonOperationDayType" text, "ProviderID" integer, "ProviderName" text,
+               "TotalNonopDaysPerProvider" bigint, "GrandTotalNonOpDays" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN coalesce(n."NonOperationalDayReimbursed", false) THEN 'Yes' ELSE 'No' END,
+           CASE WHEN n."NonOperationalPay" THEN 'Yes' ELSE 'No' END, n."NonOperationalDate", n."Description", n."NonOperationalPay",
+           coalesce(cl."ClassName", 'All'), n."NonOperationalDayReimbursed", t."ProviderNonOperationalDayType", n."ProviderID", p."ProviderName",
+           count(*) OVER (PARTITION BY n."ProviderID"), count(*) OVER ()
+    FROM "tlnkProviderNonOperationalDays" n
+    JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = n."ClassroomID"
+    LEFT JOIN "tlkpProviderNonOperationalDayType" t ON t."ProviderNonOperationalDayTypeID" = n."ProviderNonOperationalDayTypeID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR n."ProviderID" = "criProviderID")
+      AND (coalesce("criTypeID", 0) = 0 OR n."ProviderNonOperationalDayTypeID" = "criTypeID")
+      AND n."NonOperationalDate"::date BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+      AND (coalesce("criClassroomID", 0) = 0 OR n."ClassroomID" = "criClassroomID")
+      AND (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
+    ORDER BY p."ProviderName", n."NonOperationalDate"
+$$;
+
+-- Provider enrollment count: each provider's (or classroom's) maximum enrollment against the children scheduled in
+-- the month, and the share of the maximum; a provider with no maximum reads "[Need Max Enrollment]", as the report checks.
+CREATE OR REPLACE FUNCTION "srptproviderEnrollmentCount"("criProviderID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "MaximumEnrollment" text, "ActualEnrollment" bigint,
+               "PercentOfMaxEnrollment" numeric, "GroupByLabel" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."ProviderID", coalesce(nullif(max(coalesce(cl."MaximumEnrollment", p."MaximumEnrollment")), 0)::text, '[Need Max Enrollment]'),
+           count(DISTINCT x."ChildID"),
+           round(count(DISTINCT x."ChildID")::numeric / nullif(max(coalesce(cl."MaximumEnrollment", p."MaximumEnrollment")), 0), 4),
+           to_char("criStartDate", 'FMMonth YYYY')
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID" AND coalesce("criClassroomID", 0) <> 0
+    WHERE (coalesce("criProgramID", 0) = 0 AND coalesce("criProgramGroupID", 0) = 0)
+       OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID"
+                  AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID")
+                  AND (coalesce("criProgramGroupID", 0) = 0 OR sd."ProgramID" IN (SELECT g."ProgramID" FROM "tlnkProgramGroupProgram" g WHERE g."ProgramGroupID" = "criProgramGroupID")))
+    GROUP BY p."ProviderName", p."ProviderID"
+    ORDER BY p."ProviderName"
+$$;

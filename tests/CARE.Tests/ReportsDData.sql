@@ -1,0 +1,29 @@
+-- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
+-- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
+-- the payment's export date, and a second payment whose amount is 10% over its rate × units.
+DO $$
+DECLARE
+    prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
+    kid int := (SELECT "ChildID" FROM "tblChild" WHERE "LastName" = 'Kid__T__');
+    nt int := (SELECT coalesce(max("providerNoteTypeID"), 0) + 1 FROM "tlkpproviderNoteType");
+    dt int := (SELECT coalesce(max("ProviderNonOperationalDayTypeID"), 0) + 1 FROM "tlkpProviderNonOperationalDayType");
+BEGIN
+    INSERT INTO "tlkpproviderNoteType" ("providerNoteTypeID", "providerNoteType", "providerNoteTypeCode", "Message") VALUES (nt, 'Call __T__', 'C', false);
+    INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "EntryUserID", "EntryDate", "ProviderNoteTypeID", "Viewed")
+    VALUES ((SELECT coalesce(max("ProviderLogID"), 0) + 1 FROM "tlnkProviderLog"), prov, '2026-02-10', 'Note __T__', 1, '2026-02-10', nt, false);
+    INSERT INTO "tlkpProviderNonOperationalDayType" ("ProviderNonOperationalDayTypeID", "ProviderNonOperationalDayType") VALUES (dt, 'Holiday __T__');
+    INSERT INTO "tlnkProviderNonOperationalDays" ("ProviderNonOperationalDayID", "ProviderID", "NonOperationalDate", "NonOperationalPay", "Description", "ProviderNonOperationalDayTypeID")
+    SELECT m + i, prov, d, i = 1, t, dt FROM (SELECT coalesce(max("ProviderNonOperationalDayID"), 0) m FROM "tlnkProviderNonOperationalDays") x,
+        (VALUES (1, '2026-02-16'::timestamp, 'Closed __T__'), (2, '2026-05-25', 'Memorial __T__')) v(i, d, t);
+    INSERT INTO "tblProviderGAIN" ("ProviderGAINID", "ProviderID", "GAINNumber") VALUES ((SELECT coalesce(max("ProviderGAINID"), 0) + 1 FROM "tblProviderGAIN"), prov, 'G__T__');
+    UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "PrimaryLastName" = 'Fam__T__';
+    UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
+    UPDATE "tblProvider" SET "LicenseNoPreSchool" = 'LIC__T__', "MaximumEnrollment" = 4, "Email" = 'p__T__@example.org' WHERE "ProviderID" = prov;
+    UPDATE "tblAPLedger" SET "ExportDate" = '2026-03-10' WHERE "ProviderID" = prov;
+    INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate",
+        "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
+        "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
+    SELECT (SELECT max("LedgerID") + 1 FROM "tblAPLedger"), '2026-04-05', 2, 7002, "FamilyID", "ChildID", "ProgramID", "ScheduleID", prov, '2026-03-01', '2026-03-31', "PaymentTypeID", 0, 0,
+           100, 5, 550, false, 1, false, false, false, 0, false, false, false, false
+    FROM "tblAPLedger" WHERE "ProviderID" = prov;
+END $$;

@@ -1,0 +1,111 @@
+Imports System.IO
+Imports System.Text
+Imports CAREData
+
+''' <summary>
+''' Report jobs J181–J212 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' rows back from the file (the PDF stand-in writes each text as "(text) Tj"). The rows are ReportsAData.sql's world
+''' with ReportsDData.sql's additions, under a unique tag; then the calculations the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsDTests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Prov, Prog As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        For Each f In {"ReportsAData.sql", "ReportsDData.sql"}
+            Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", f)).Replace("__T__", T))
+        Next
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+        Prog = Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'")
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program); the file's text.</summary>
+    Private Function Report(path As String, criteria As String) As String
+        Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
+        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString())
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, body))
+    End Function
+
+    Private Sub AssertPdf(file As String, texts As String)
+        Assert.Contains("%PDF", file)
+        For Each s In texts.Replace("{T}", T).Split("|"c)
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("/Reports/InitialSheetReport/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
+    <InlineData("/Reports/LIC9040Report/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
+    <InlineData("/Reports/MealCountReport/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/06/2026", "Room {T}|Provider {T}|February 2,2026 - February 6,2026")>
+    <InlineData("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Provider {T}|1 Main St, Town{T}, CA 95000|Kim Kid{T}")>
+    <InlineData("/Reports/ProviderListingByProgramReport/DisplayReport", "DivisionID=0&ProgramID={G}&StartDate=03/01/2026&StopDate=04/30/2026", "Provider {T}|Kid{T}, Kim|Fam{T}, Pat")>
+    <InlineData("/Reports/ProviderLogNotesReport/DisplayReport", "ProviderID={P}&StartDate=02/01/2026&StopDate=02/28/2026", "Note {T}|Call {T}|System Administrator")>
+    <InlineData("/Reports/PaymentExportLogReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=03/31/2026&DataSource=1", "7001|1234.5600|3/10/2026")>
+    <InlineData("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/01/2026&StopDate=04/30/2026&BatchNumberFrom=2&BatchNumberTo=2", "CASE{T}|CID{T}|G{T}|550.0000")>
+    Public Sub J184_J185_J186_J187_J193_J195_J199_J207_J208_ScheduleAndLedgerListings(path As String, criteria As String, texts As String)
+        AssertPdf(Report(path, criteria), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J184_DateChecks()
+        Assert.Contains("You must enter a start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StopDate=02/13/2026"))
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StartDate=02/13/2026&StopDate=02/02/2026"))
+    End Sub
+
+    <Fact>
+    Public Sub J189_MonthlyAttendanceBillingTotals()
+        ' Two days in February (8 and 5 hours): the month's days and hours.
+        AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
+                  "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
+    End Sub
+
+    <Fact>
+    Public Sub J192_OutstandingInvoices_OnlyUnpaidMonths()
+        ' March is paid (voucher 7002), April is not: April's full-time rate is outstanding.
+        AssertPdf(Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=4"), "04/2026|$50.00|Kid{T}, Kim")
+        Assert.DoesNotContain("(03/2026)", Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"))
+    End Sub
+
+    <Fact>
+    Public Sub J196_PaymentSummaryByMonth()
+        AssertPdf(Report("/Reports/PaymentSummaryReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=04/30/2026&DataSource=1&ProgramID={G}"),
+                  "Fam{T}, Pat|111-22-3333|February 2026|March 2026|1784.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J197_PaymentValidation_ExcessPercentage()
+        ' Voucher 7002 pays 550 for 5 units at 100: 10% over; 7001 pays exactly its rate × units.
+        Dim file = Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=5&ProgramID={G}")
+        AssertPdf(file, "7002|550.0000|500.00|10.00")
+        Assert.DoesNotContain("(7001)", file)
+        Assert.DoesNotContain("(7002)", Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=20&ProgramID={G}"))
+    End Sub
+
+    <Fact>
+    Public Sub J206_EnrollmentShareOfMaximum()
+        ' One child scheduled against a maximum of 4.
+        AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")
+    End Sub
+
+    <Fact>
+    Public Sub J210_NonOperationalDays_CountedPerProvider()
+        Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
+        AssertPdf(file, "Closed {T}|Holiday {T}|1")
+        Assert.DoesNotContain("Memorial", file)
+    End Sub
+End Class
