@@ -91,6 +91,9 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J097_J113_J114_SetupListings()
+        For Each listing In {"AgencyReport", "BankAccountReport", "BillingCategoryReport"}
+            Assert.Contains("action=""/Reports/" & listing & "/DisplayReport""", Site.GetPage("/Reports/" & listing))
+        Next
         AssertPdf(Report("/Reports/AgencyReport/DisplayReport"), "Child Care Agency")
         AssertPdf(Report("/Reports/BankAccountReport/DisplayReport"), "Bank " & T, "555" & T)
         AssertPdf(Report("/Reports/BillingCategoryReport/DisplayReport"), "Billing " & T)
@@ -98,6 +101,7 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J098_AgencyVoucherSummaryExport()
+        Assert.Contains("name=""FiscalStartDate"" value=""07/01/2026", Site.GetPage("/Reports/AgencyVoucherSummaryReport"))
         Assert.Contains("Provider " & T & ",1,1,1234.5600,1234.5600", Report("/Reports/AgencyVoucherSummaryReport/Export", "DivisionID", "0", "ProviderID", Prov.ToString(),
             "ReportDate", "06/30/2026", "FiscalStartDate", "07/01/2025", "FiscalStopDate", "06/30/2026", "isExcelExport", "1"))
     End Sub
@@ -179,8 +183,13 @@ Public Class ReportsATests
     <Fact>
     Public Sub J119_J120_CCB18DetailAndCD9400()
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
-        AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
-                  "Kid" & T, "8", "@", "A")
+        ' The CCB-18 form itself shows the comments of the division's saved header (its layout binds no other column).
+        Site.Post("/Reports/CCB18Report/SaveHeader/1", "DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T)
+        AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026"), "Comment " & T)
+        ' The division's header (agency name) saved on its screen heads the CD-9400.
+        Site.Post("/Reports/CD9400Report/SaveHeader/1", "DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T)
+        AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
+                  "Kim Kid" & T, "8", "@", "A", "Agency " & T)
     End Sub
 
     ''' <summary>A report procedure called the way ReportController.Preview calls it; its rows.</summary>
