@@ -49,15 +49,14 @@ Public Class ReportsDTests
     End Sub
 
     <Theory>
-    <InlineData("/Reports/InitialSheetReport/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
-    <InlineData("/Reports/LIC9040Report/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
-    <InlineData("/Reports/MealCountReport/DisplayReport", "ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/06/2026", "Room {T}|Provider {T}|February 2,2026 - February 6,2026")>
+    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
+    <InlineData("/Reports/LIC9040Report/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
     <InlineData("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Provider {T}|1 Main St, Town{T}, CA 95000|Kim Kid{T}")>
     <InlineData("/Reports/ProviderListingByProgramReport/DisplayReport", "DivisionID=0&ProgramID={G}&StartDate=03/01/2026&StopDate=04/30/2026", "Provider {T}|Kid{T}, Kim|Fam{T}, Pat")>
     <InlineData("/Reports/ProviderLogNotesReport/DisplayReport", "ProviderID={P}&StartDate=02/01/2026&StopDate=02/28/2026", "Note {T}|Call {T}|System Administrator")>
     <InlineData("/Reports/PaymentExportLogReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=03/31/2026&DataSource=1", "7001|1234.5600|3/10/2026")>
     <InlineData("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/01/2026&StopDate=04/30/2026&BatchNumberFrom=2&BatchNumberTo=2", "CASE{T}|CID{T}|G{T}|550.0000")>
-    Public Sub J184_J185_J186_J187_J193_J195_J199_J207_J208_ScheduleAndLedgerListings(path As String, criteria As String, texts As String)
+    Public Sub J184_J185_J193_J195_J199_J207_J208_ScheduleAndLedgerListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 

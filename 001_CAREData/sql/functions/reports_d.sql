@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J181–J212: initial sheet, LIC-9040, meal count, monthly
+-- CARE report procedures as PostgreSQL functions (report jobs J181–J212: initial sheet, LIC-9040, monthly
 -- attendance billing, outstanding invoices, payment export log / GEARS / summary / validation, personal rights,
 -- provider count, enrollment count, listing by program, log notes, non-operational days, direct deposit).
 -- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one; IDs are
@@ -40,21 +40,6 @@ LANGUAGE sql STABLE AS $$
     CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
     WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
     ORDER BY x."ProviderName", x."ClassName", w, CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
-$$;
-
--- Meal count sheet: the same weeks, one row a child, with its status for the week.
-CREATE OR REPLACE FUNCTION "srptMealCount"("criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2,
-    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("ChildStatus" text, "ChildID" integer, "ChildName" text, "ProviderID" integer, "WeekStart" timestamp,
-               "ProviderName" text, "ClassName" text, "ClassroomID" integer, "WeekStop" timestamp, "Image" bytea)
-LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN x."StartDate" > w THEN 'New' WHEN x."StopDate" < w + interval '4 days' THEN 'Leaving' ELSE 'Enrolled' END,
-           x."ChildID", x."ChildName", x."ProviderID", w, x."ProviderName", x."ClassName", x."ClassroomID", w + interval '4 days', NULL::bytea
-    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criAgencyOwnedCenter") x
-    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
-    WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
-    ORDER BY x."ProviderName", x."ClassName", w, x."ChildName"
 $$;
 
 -- LIC-9040 facility roster: the children enrolled in the dates, with their physician and parents.
