@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, an RMR alert, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -16,6 +16,8 @@ BEGIN
     SELECT m + i, prov, d, i = 1, t, dt FROM (SELECT coalesce(max("ProviderNonOperationalDayID"), 0) m FROM "tlnkProviderNonOperationalDays") x,
         (VALUES (1, '2026-02-16'::timestamp, 'Closed __T__'), (2, '2026-05-25', 'Memorial __T__')) v(i, d, t);
     INSERT INTO "tblProviderGAIN" ("ProviderGAINID", "ProviderID", "GAINNumber") VALUES ((SELECT coalesce(max("ProviderGAINID"), 0) + 1 FROM "tblProviderGAIN"), prov, 'G__T__');
+    INSERT INTO "tblProviderPaymentRMRAlert" ("ProviderPaymentAlertRMRRMRID", "ProviderID", "ChildID", "StartDate", "StopDate", "Description", "EntryDate", "EntryUserID")
+    VALUES ((SELECT coalesce(max("ProviderPaymentAlertRMRRMRID"), 0) + 1 FROM "tblProviderPaymentRMRAlert"), prov, kid, '2026-02-01', '2026-02-28', 'Over RMR __T__', now(), 1);
     UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "PrimaryLastName" = 'Fam__T__';
     UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
     UPDATE "tblProvider" SET "LicenseNoPreSchool" = 'LIC__T__', "MaximumEnrollment" = 4, "Email" = 'p__T__@example.org' WHERE "ProviderID" = prov;

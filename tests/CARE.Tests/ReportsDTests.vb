@@ -56,7 +56,9 @@ Public Class ReportsDTests
     <InlineData("/Reports/ProviderLogNotesReport/DisplayReport", "ProviderID={P}&StartDate=02/01/2026&StopDate=02/28/2026", "Note {T}|Call {T}|System Administrator")>
     <InlineData("/Reports/PaymentExportLogReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=03/31/2026&DataSource=1", "7001|1234.5600|3/10/2026")>
     <InlineData("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/01/2026&StopDate=04/30/2026&BatchNumberFrom=2&BatchNumberTo=2", "CASE{T}|CID{T}|G{T}|550.0000")>
-    Public Sub J184_J185_J193_J195_J199_J207_J208_ScheduleAndLedgerListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/ProviderPaymentAlertRMRReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=12/31/2026", "Over RMR {T}|2/1/2026|2/28/2026|System Administrator")>
+    <InlineData("/Reports/ProviderCountReport/DisplayReport", "ProviderID={P}&GroupBy=2&EffectiveStartDate=01/01/2026&EffectiveStopDate=12/31/2026", "Town{T}|Provider {T}|95000|1")>
+    Public Sub J184_J185_J193_J195_J199_J204_J207_J208_J211_ScheduleLedgerAndProviderListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 

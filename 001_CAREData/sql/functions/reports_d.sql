@@ -335,3 +335,57 @@ LANGUAGE sql STABLE AS $$
     GROUP BY p."ProviderName", p."ProviderID"
     ORDER BY p."ProviderName"
 $$;
+
+-- Provider count: each provider chosen by type, zip codes, status (held in the status dates) and inactive flag
+-- (1 inactive, 0 active, 2 all; inactive is a current status marked inactive), with the children scheduled in the
+-- effective dates and its licensed capacities. GroupBy/SortBy 1 provider type, 2 city, 3 zip code, else none / name.
+CREATE OR REPLACE FUNCTION "srptProviderCount"("criProviderID" double precision DEFAULT 0, "criProviderTypeID" double precision DEFAULT 0,
+    "criZipCodeFrom" text DEFAULT NULL, "criZipCodeTo" text DEFAULT NULL, "criScheduleEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criScheduleEffectiveDateTo" timestamp DEFAULT NULL, "criProviderStatusID" double precision DEFAULT 0,
+    "criProviderStatusDateFrom" timestamp DEFAULT NULL, "criProviderStatusDateTo" timestamp DEFAULT NULL,
+    "criProviderInactive" double precision DEFAULT 2, "criSortBy" double precision DEFAULT 4, "criGroupBy" double precision DEFAULT 4)
+RETURNS TABLE ("ProviderName" text, "City" text, "Phone" text, "ProviderType" text, "EnrollmentCount" bigint, "LicCapInf" integer,
+               "LicCapPS" integer, "LicCapSA" integer, "LicCapFCC" integer, "GroupByLabel" text, "GroupBy" text, "ZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."City", p."Phone", t."ProviderType",
+           (SELECT count(DISTINCT sc."ChildID") FROM "tblSchedule" sc WHERE sc."ProviderID" = p."ProviderID"
+              AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(sc."StopDate", 'infinity') >= "criScheduleEffectiveDateFrom")
+              AND ("criScheduleEffectiveDateTo" IS NULL OR sc."StartDate" <= "criScheduleEffectiveDateTo")),
+           p."LicCapInf"::int, p."LicCapPS"::int, p."LicCapSA"::int, p."LicCapFCC"::int,
+           CASE "criGroupBy" WHEN 1 THEN 'Provider Type:' WHEN 2 THEN 'City:' WHEN 3 THEN 'Zip Code:' ELSE '' END,
+           CASE "criGroupBy" WHEN 1 THEN t."ProviderType" WHEN 2 THEN p."City" WHEN 3 THEN p."ZipCode" ELSE '' END,
+           p."ZipCode"
+    FROM "tblProvider" p
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+      AND ("criZipCodeFrom" IS NULL OR p."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR p."ZipCode" <= "criZipCodeTo")
+      AND (coalesce("criProviderStatusID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProviderStatus" s WHERE s."ProviderID" = p."ProviderID"
+             AND s."StatusID" = "criProviderStatusID"
+             AND ("criProviderStatusDateFrom" IS NULL OR coalesce(s."StatusStopDate", 'infinity') >= "criProviderStatusDateFrom")
+             AND ("criProviderStatusDateTo" IS NULL OR s."StatusStartDate" <= "criProviderStatusDateTo")))
+      AND (coalesce("criProviderInactive", 2) NOT IN (0, 1) OR ("criProviderInactive" = 1) = EXISTS (
+             SELECT 1 FROM "tlnkProviderStatus" s JOIN "tlkpProviderStatus" k ON k."ProviderStatusID" = s."StatusID"
+             WHERE s."ProviderID" = p."ProviderID" AND k."ProviderStatusInactive" AND s."StatusStartDate" <= now()
+               AND coalesce(s."StatusStopDate", 'infinity') >= now()))
+    ORDER BY 11, CASE "criSortBy" WHEN 1 THEN t."ProviderType" WHEN 2 THEN p."City" WHEN 3 THEN p."ZipCode" ELSE p."ProviderName" END, 1
+$$;
+
+-- Provider payment RMR alerts of the dates, with who entered and changed them.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentAlertRMR"("criProviderID" double precision DEFAULT 0, "crichildID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "StartDate" timestamp, "LogNotes" text, "EntryDate" timestamp, "UpdateDate" timestamp,
+               "StopDate" timestamp, "EntryUserFirstName" text, "EntryUserLastName" text, "UpdateUserFirstName" text, "UpdateUserLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", a."ProviderID", a."StartDate", a."Description", a."EntryDate", a."UpdateDate", a."StopDate",
+           eu."FirstName", eu."LastName", uu."FirstName", uu."LastName"
+    FROM "tblProviderPaymentRMRAlert" a
+    JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tlkpUser" eu ON eu."UserID" = a."EntryUserID"
+    LEFT JOIN "tlkpUser" uu ON uu."UserID" = a."UpdateUserID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND (coalesce("crichildID", 0) = 0 OR a."ChildID" = "crichildID")
+      AND ("criStartDate" IS NULL OR coalesce(a."StopDate", 'infinity') >= "criStartDate")
+      AND ("criStopDate" IS NULL OR coalesce(a."StartDate", '-infinity') <= "criStopDate")
+    ORDER BY p."ProviderName", a."StartDate"
+$$;
