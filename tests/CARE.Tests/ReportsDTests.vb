@@ -58,7 +58,8 @@ Public Class ReportsDTests
     <InlineData("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/01/2026&StopDate=04/30/2026&BatchNumberFrom=2&BatchNumberTo=2", "CASE{T}|CID{T}|G{T}|550.0000")>
     <InlineData("/Reports/ProviderPaymentAlertRMRReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=12/31/2026", "Over RMR {T}|2/1/2026|2/28/2026|System Administrator")>
     <InlineData("/Reports/ProviderCountReport/DisplayReport", "ProviderID={P}&GroupBy=2&EffectiveStartDate=01/01/2026&EffectiveStopDate=12/31/2026", "Town{T}|Provider {T}|95000|1")>
-    Public Sub J184_J185_J193_J195_J199_J204_J207_J208_J211_ScheduleLedgerAndProviderListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/ProviderDirectDepositReport/DisplayReport", "ProviderID={P}&EFTNotificationNo=EFT{T}", "V1|V2|$100.25|$200.50|***300.75***|Payee {T}")>
+    Public Sub J184_J185_J193_J195_J199_J204_J205_J207_J208_J211_ScheduleLedgerAndProviderListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 
@@ -95,6 +96,12 @@ Public Class ReportsDTests
         AssertPdf(file, "7002|550.0000|500.00|10.00")
         Assert.DoesNotContain("(7001)", file)
         Assert.DoesNotContain("(7002)", Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=20&ProgramID={G}"))
+    End Sub
+
+    <Fact>
+    Public Sub J203_ProjectionSummary_ActualAndRemaining()
+        ' Paid 1234.56 + 550 since July; April to June remain at the schedule's full-time rate of 50 a month.
+        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|150.0000|0")
     End Sub
 
     <Fact>

@@ -389,3 +389,53 @@ LANGUAGE sql STABLE AS $$
       AND ("criStopDate" IS NULL OR coalesce(a."StartDate", '-infinity') <= "criStopDate")
     ORDER BY p."ProviderName", a."StartDate"
 $$;
+
+-- Provider direct deposit notification: the lines of a provider's EFT notifications (one notification when its
+-- number is given), with the notice's total, the agency's address and the pay-to address. Each notification is
+-- one group (DuplicateValue).
+CREATE OR REPLACE FUNCTION "srptProviderDirectDepositNotification"("criProviderID" double precision DEFAULT 0, "criEFTNotificationNo" text DEFAULT NULL)
+RETURNS TABLE ("VoucherNumber" text, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text, "Amount" numeric,
+               "CheckTotal" numeric, "DuplicateValue" text, "PayToAddress" text, "PayToCityStateZip" text, "TotalString" text, "PayTo" text,
+               "ProviderAPID" text, "EFTNotificationNo" text, "AgencyCityStateZip" text, "AgencyTelephone" text, "AgencyAddress" text,
+               "CheckDate" timestamp, "ProviderDirectDepositNotificationNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT n."InvoiceNumber", concat_ws(' ', n."DetailDescription1", n."DetailDescription2"), n."PaymentStartDate", n."PaymentStopDate",
+           n."PaymentType", n."InvoiceAmount", sum(n."InvoiceAmount") OVER w, n."EFTNotificationNo"::text, n."ProviderAddress1",
+           n."ProviderCity" || ', ' || n."ProviderState" || ' ' || n."ProviderZipCode",
+           '***' || trim(to_char(sum(n."InvoiceAmount") OVER w, '999,999,990.00')) || '***', n."ProviderName", n."VendorID",
+           n."EFTNotificationNo"::text, a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Address1", n."CheckDate",
+           n."CheckNumber"::text, NULL::bytea
+    FROM "tblProviderDirectDepositNotification" n
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criProviderID", 0) = 0 OR n."ProviderID" = "criProviderID")
+      AND (coalesce("criEFTNotificationNo", '') = '' OR n."EFTNotificationNo"::text = "criEFTNotificationNo")
+    WINDOW w AS (PARTITION BY n."EFTNotificationNo")
+    ORDER BY n."EFTNotificationNo", n."InvoiceNumber"
+$$;
+
+-- Projection summary of a month: by program, what was paid from the fiscal year's start (July 1) through the
+-- month, what waits in the payment queue, and the projection of the rest of the fiscal year: each active
+-- schedule line's full-time rate for each month after the month that the schedule still covers.
+CREATE OR REPLACE FUNCTION "srptProjectionSummary"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "TotalActual" numeric, "TotalPending" numeric, "TotalProjectionRemaining" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date(extract(year FROM "criStartDate")::int - (extract(month FROM "criStartDate") < 7)::int, 7, 1)::timestamp s),
+    pr AS (SELECT p."ProgramID" FROM "tblProgram" p WHERE coalesce("criProgramID", 0) = 0 OR p."ProgramID" = "criProgramID")
+    SELECT pr."ProgramID",
+           (SELECT coalesce(sum(l."Total"), 0) FROM "tblAPLedger" l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+            WHERE l."ProgramID" = pr."ProgramID" AND NOT l."Void" AND l."StartDate" >= fy.s AND l."StartDate" <= "criStopDate"
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")),
+           (SELECT coalesce(sum(q."Total"), 0) FROM "tblProviderPaymentQueue" q JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+            WHERE q."ProgramID" = pr."ProgramID" AND q."StartDate" >= fy.s AND q."StartDate" <= "criStopDate"
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")),
+           (SELECT coalesce(sum(sd."FullTimeRate"), 0) FROM "tblScheduleDetail" sd
+            JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID" JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+            JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+            CROSS JOIN generate_series(date_trunc('month', "criStopDate") + interval '1 month', fy.s + interval '11 months', interval '1 month') m
+            WHERE sd."ProgramID" = pr."ProgramID" AND sc."StartDate" < m + interval '1 month' AND coalesce(sc."StopDate", 'infinity') >= m
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID"))
+    FROM pr, fy
+    WHERE coalesce("criProgramID", 0) <> 0 OR EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ProgramID" = pr."ProgramID" AND l."StartDate" >= fy.s)
+    ORDER BY pr."ProgramID"
+$$;

@@ -1,0 +1,5 @@
+<%@ Page Title="Projection Summary" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Projection Summary</h2>
+    <% Html.RenderPartial("ReportCriteria", "DisplayReport DivisionID~0 ProgramID Year Month isExcelExport*1:CSV|2:Excel") %>
+</asp:Content>
