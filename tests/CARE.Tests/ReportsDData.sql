@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, two polio doses, an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -24,6 +24,11 @@ BEGIN
     SELECT m + i, 4400 + prov, 'EFT__T__', '2026-03-06', prov, 'AP__T__', 'Payee __T__', '1 Main St', 'Town__T__', 'CA', '95000', 'Kim Kid__T__',
            'V' || i, '2026-02-01', '2026-02-28', 'Care __T__', i * 100.25
     FROM (SELECT coalesce(max("ProviderDirectDepositNotificationID"), 0) m FROM "tblProviderDirectDepositNotification") x, generate_series(1, 2) i;
+    INSERT INTO "tlkpImmunization" ("ImmunizationID", "ImmunizationCode", "Immunization")
+    VALUES ((SELECT coalesce(max("ImmunizationID"), 0) + 1 FROM "tlkpImmunization"), 'POLIO', 'Polio __T__');
+    INSERT INTO "tlnkChildImmunization" ("ChildImmunizationID", "ChildID", "ImmunizationID", "ImmunizationDate")
+    SELECT m + i, kid, (SELECT max("ImmunizationID") FROM "tlkpImmunization"), d
+    FROM (SELECT coalesce(max("ChildImmunizationID"), 0) m FROM "tlnkChildImmunization") x, (VALUES (1, '2022-05-01'::timestamp), (2, '2022-07-01')) v(i, d);
     UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "PrimaryLastName" = 'Fam__T__';
     UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
     UPDATE "tblProvider" SET "LicenseNoPreSchool" = 'LIC__T__', "MaximumEnrollment" = 4, "Email" = 'p__T__@example.org' WHERE "ProviderID" = prov;

@@ -439,3 +439,108 @@ LANGUAGE sql STABLE AS $$
     WHERE coalesce("criProgramID", 0) <> 0 OR EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ProgramID" = pr."ProgramID" AND l."StartDate" >= fy.s)
     ORDER BY pr."ProgramID"
 $$;
+
+-- The date of a child's n-th dose of a vaccine (its immunization codes, as rptaImmunizations reads them).
+CREATE OR REPLACE FUNCTION "rptdDose"(kid integer, codes text[], n integer)
+RETURNS timestamp LANGUAGE sql STABLE AS $$
+    SELECT ci."ImmunizationDate" FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i ON i."ImmunizationID" = ci."ImmunizationID"
+    WHERE ci."ChildID" = kid AND ci."ImmunizationDate" IS NOT NULL AND (upper(i."ImmunizationCode") LIKE ANY (codes))
+    ORDER BY ci."ImmunizationDate" OFFSET n - 1 LIMIT 1
+$$;
+
+-- Whether a child holds an exemption (ExemptReason 1 personal belief, 2 permanent medical, 3 temporary medical,
+-- 5 IEP) for a vaccine (none: any), in force on the date.
+CREATE OR REPLACE FUNCTION "rptdExempt"(kid integer, reason integer, codes text[], d timestamp)
+RETURNS boolean LANGUAGE sql STABLE AS $$
+    SELECT EXISTS (SELECT 1 FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i ON i."ImmunizationID" = ci."ImmunizationID"
+                   WHERE ci."ChildID" = kid AND ci."ExemptReason" = reason AND (codes IS NULL OR upper(i."ImmunizationCode") LIKE ANY (codes))
+                     AND (ci."ExemptStopDate" IS NULL OR ci."ExemptStopDate" >= coalesce(d, now())))
+$$;
+
+-- A flag as the reports compare it: 1 or 0 (none is 0).
+CREATE OR REPLACE FUNCTION "rptdFlag"(b boolean) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT coalesce(b, false)::int $$;
+
+-- The immunization record (school/child care card) of each child enrolled on the effective date: the dose dates of
+-- each vaccine, the ages at the doses that the requirements count, the exemptions, whether the child care
+-- requirements are met (3 polio, 4 DTP, 1 MMR, 3 hepatitis B, 1 Hib, 1 varicella) and when, the sex and ethnicity.
+CREATE OR REPLACE FUNCTION "srptImmunizationRecord"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "BirthDate" timestamp, "PrimaryLastName" text, "PrimaryFirstName" text,
+               "PrimaryHomePhone" text, "ZipCode" text, "SexMale" integer, "SexFemale" integer, "Hispanic" integer, "White" integer,
+               "Black" integer, "Asian" integer, "AmericanIndian" integer, "NativeHawaiian" integer, "Other" integer, "OtherDescription" text,
+               "Polio1" timestamp, "Polio2" timestamp, "Polio3" timestamp, "Polio4" timestamp, "DTD1" timestamp, "DTD2" timestamp,
+               "DTD3" timestamp, "DTD4" timestamp, "DTD5" timestamp, "DTD6" timestamp, "MMR1" timestamp, "MMR2" timestamp, "HIB1" timestamp,
+               "HIB2" timestamp, "HIB3" timestamp, "HIB4" timestamp, "HEPB1" timestamp, "HEPB2" timestamp, "HEPB3" timestamp,
+               "Varicella1" timestamp, "Varicella2" timestamp, "Polio3Age" integer, "DTD3Age" integer, "DTD4Age" integer, "MMR1Age" integer,
+               "DTD6Age" integer, "PolioPME" integer, "dtdPME" integer, "MMRPME" integer, "HIBPME" integer, "HEPBPME" integer,
+               "VaricellaPME" integer, "HEPaPME" integer, "PBEChildCare" integer, "PBEKtoTwelve" integer, "TMEChildCare" integer,
+               "TMEKtoTwelve" integer, "TME7thGrade" integer, "IEPChildCare" integer, "IEPKtoTwelve" integer, "IEP7thGrade" integer,
+               "INDKtoTwelve" integer, "IND7thGrade" integer, "HOMEKtoTwelve" integer, "HOME7thGrade" integer, "AllReqVacChildCare" integer,
+               "AllReqVacKtoTwelve" integer, "AllReqVac7thGrade" integer, "ReqMetDateChildCare" timestamp, "ReqMetDateKtoTwelve" timestamp,
+               "ReqMetDateSeventhGrade" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT c.*, f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryHomePhone", f."ZipCode" fzip, g."GenderCode", e."Ethnicity",
+               "rptdDose"(c."ChildID", '{POLIO%}', 3) p3, "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 4) d4, "rptdDose"(c."ChildID", '{MMR}', 1) m1,
+               "rptdDose"(c."ChildID", '{HEPB,HEB}', 3) h3, "rptdDose"(c."ChildID", '{HIB}', 1) b1, "rptdDose"(c."ChildID", '{VAR,VARICELLA}', 1) v1
+        FROM "tblChild" c
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+        LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+          AND EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID"
+                      AND ("criEffectiveDate" IS NULL OR (s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate")))
+          AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp WHERE cp."ChildID" = c."ChildID" AND cp."ProgramID" = "criProgramID"))
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp JOIN "tlnkProgramGroupProgram" g ON g."ProgramID" = cp."ProgramID"
+                                                              WHERE cp."ChildID" = c."ChildID" AND g."ProgramGroupID" = "criProgramGroupID")))
+    SELECT c."ChildID", c."LastName", c."FirstName", c."BirthDate", c."PrimaryLastName", c."PrimaryFirstName", c."PrimaryHomePhone", c.fzip,
+           "rptdFlag"(upper(c."GenderCode") = 'M'), "rptdFlag"(upper(c."GenderCode") = 'F'), "rptdFlag"(c."Ethnicity" ILIKE '%hispanic%'),
+           "rptdFlag"(c."Ethnicity" ILIKE '%white%'), "rptdFlag"(c."Ethnicity" ILIKE '%black%'), "rptdFlag"(c."Ethnicity" ILIKE '%asian%'),
+           "rptdFlag"(c."Ethnicity" ILIKE '%indian%'), "rptdFlag"(c."Ethnicity" ILIKE '%hawaiian%'),
+           "rptdFlag"(c."Ethnicity" !~* 'hispanic|white|black|asian|indian|hawaiian'), c."Ethnicity",
+           "rptdDose"(c."ChildID", '{POLIO%}', 1), "rptdDose"(c."ChildID", '{POLIO%}', 2), c.p3, "rptdDose"(c."ChildID", '{POLIO%}', 4),
+           "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 1), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 2), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 3),
+           c.d4, "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 5), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 6),
+           c.m1, "rptdDose"(c."ChildID", '{MMR}', 2), c.b1, "rptdDose"(c."ChildID", '{HIB}', 2), "rptdDose"(c."ChildID", '{HIB}', 3),
+           "rptdDose"(c."ChildID", '{HIB}', 4), "rptdDose"(c."ChildID", '{HEPB,HEB}', 1), "rptdDose"(c."ChildID", '{HEPB,HEB}', 2), c.h3,
+           c.v1, "rptdDose"(c."ChildID", '{VAR,VARICELLA}', 2),
+           extract(year FROM age(c.p3, c."BirthDate"))::int, extract(year FROM age("rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 3), c."BirthDate"))::int,
+           extract(year FROM age(c.d4, c."BirthDate"))::int, extract(year FROM age(c.m1, c."BirthDate"))::int,
+           extract(year FROM age("rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 6), c."BirthDate"))::int,
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{POLIO%}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{DTP,DTAP,DTD}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{MMR}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HIB}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HEPB,HEB}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{VAR,VARICELLA}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HEPA}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 1, NULL, "criEffectiveDate")), 0, "rptdFlag"("rptdExempt"(c."ChildID", 3, NULL, "criEffectiveDate")), 0, 0,
+           "rptdFlag"("rptdExempt"(c."ChildID", 5, NULL, "criEffectiveDate")), 0, 0, 0, 0, 0, 0,
+           "rptdFlag"(c.p3 IS NOT NULL AND c.d4 IS NOT NULL AND c.m1 IS NOT NULL AND c.h3 IS NOT NULL AND c.b1 IS NOT NULL AND c.v1 IS NOT NULL), 0, 0,
+           CASE WHEN c.p3 IS NOT NULL AND c.d4 IS NOT NULL AND c.m1 IS NOT NULL AND c.h3 IS NOT NULL AND c.b1 IS NOT NULL AND c.v1 IS NOT NULL
+                THEN greatest(c.p3, c.d4, c.m1, c.h3, c.b1, c.v1) END, NULL::timestamp, NULL::timestamp
+    FROM c
+    ORDER BY c."LastName", c."FirstName"
+$$;
+
+-- Center-based immunization report: each child scheduled with the provider in the dates, its age, the doses of each
+-- vaccine and whether it holds an exemption; the provider's children, those under 3 and those exempt.
+CREATE OR REPLACE FUNCTION "srptImmunizationReport_CenterBased"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ChildName" text, "DetailCounter" bigint, "StartDate" timestamp, "ProviderName" text, "ChildID" integer,
+               "BirthDate" timestamp, "Age" integer, "HepatitusB" bigint, "DTP" bigint, "ChickenPox" bigint, "MMR" bigint, "Polio" bigint,
+               "HIB" bigint, "Waiver" text, "TotalChildren" bigint, "TotalChildrenUnder3" bigint, "TotalWaiver" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (
+        SELECT i.*, c."BirthDate", p."ProviderName", i.pbe OR i.pme OR i.tme OR i.cond OR i.iep w,
+               (SELECT min(s."StartDate") FROM "tblSchedule" s WHERE s."ChildID" = i."ChildID" AND s."ProviderID" = i."ProviderID") sd
+        FROM "rptaImmunizations"(0, 0, 0, coalesce("criProviderID", 0)::int, 0, "criStartDate", "criStopDate") i
+        JOIN "tblChild" c ON c."ChildID" = i."ChildID"
+        JOIN "tblProvider" p ON p."ProviderID" = i."ProviderID")
+    SELECT x."ProviderID", x."LastName" || ', ' || x."FirstName", row_number() OVER (PARTITION BY x."ProviderID" ORDER BY x."LastName", x."FirstName"),
+           x.sd, x."ProviderName", x."ChildID", x."BirthDate", extract(year FROM age(coalesce("criStopDate", now()), x."BirthDate"))::int,
+           x.hepb, x.dtp, x.var, x.mmr, x.polio, x.hib, CASE WHEN x.w THEN 'Yes' ELSE 'No' END,
+           count(*) OVER p, count(*) FILTER (WHERE age(coalesce("criStopDate", now()), x."BirthDate") < interval '3 years') OVER p,
+           count(*) FILTER (WHERE x.w) OVER p
+    FROM x
+    WINDOW p AS (PARTITION BY x."ProviderID")
+    ORDER BY x."ProviderName", 3
+$$;
