@@ -11,7 +11,7 @@ Imports CAREData
 Public Class ReportsDTests
     Private ReadOnly Site As SiteFixture
     Private ReadOnly T As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7)
-    Private ReadOnly Prov, Prog, Kid As Integer
+    Private ReadOnly Prov, Prog, Kid, Fam As Integer
 
     Public Sub New(site As SiteFixture)
         Me.Site = site
@@ -21,6 +21,7 @@ Public Class ReportsDTests
         Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
         Prog = Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'")
         Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
     End Sub
 
     ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
@@ -35,10 +36,10 @@ Public Class ReportsDTests
         End Using
     End Function
 
-    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program, {K} the child); the file's text.</summary>
+    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program, {K} the child, {F} the family); the file's text.</summary>
     Private Function Report(path As String, criteria As String) As String
         Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
-        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString()).Replace("{K}", Kid.ToString())
+        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString()).Replace("{K}", Kid.ToString()).Replace("{F}", Fam.ToString())
         Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, body))
     End Function
 
@@ -62,7 +63,8 @@ Public Class ReportsDTests
     <InlineData("/Reports/ProviderDirectDepositReport/DisplayReport", "ProviderID={P}&EFTNotificationNo=EFT{T}", "V1|V2|$100.25|$200.50|***300.75***|Payee {T}")>
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport", "DivisionID=0&ChildID={K}&EffectiveDate=03/01/2026", "Kid{T},Kim|Fam{T},Pat|5/1/2022 12:00:00|7/1/2022 12:00:00")>
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport_CenterBased", "ProviderID={P}&StartDate=03/01/2026&StopDate=03/31/2026", "Kid{T}, Kim|3/1/2022|4|2")>
-    Public Sub J181_J184_J185_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
+    Public Sub J181_J184_J185_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 

@@ -344,14 +344,14 @@ CREATE OR REPLACE FUNCTION "srptProviderCount"("criProviderID" double precision 
     "criScheduleEffectiveDateTo" timestamp DEFAULT NULL, "criProviderStatusID" double precision DEFAULT 0,
     "criProviderStatusDateFrom" timestamp DEFAULT NULL, "criProviderStatusDateTo" timestamp DEFAULT NULL,
     "criProviderInactive" double precision DEFAULT 2, "criSortBy" double precision DEFAULT 4, "criGroupBy" double precision DEFAULT 4)
-RETURNS TABLE ("ProviderName" text, "City" text, "Phone" text, "ProviderType" text, "EnrollmentCount" bigint, "LicCapInf" integer,
-               "LicCapPS" integer, "LicCapSA" integer, "LicCapFCC" integer, "GroupByLabel" text, "GroupBy" text, "ZipCode" text)
+RETURNS TABLE ("ProviderName" text, "City" text, "Phone" text, "ProviderType" text, "EnrollmentCount" bigint, "LicCapInf" text,
+               "LicCapPS" text, "LicCapSA" text, "LicCapFCC" text, "GroupByLabel" text, "GroupBy" text, "ZipCode" text)
 LANGUAGE sql STABLE AS $$
     SELECT p."ProviderName", p."City", p."Phone", t."ProviderType",
            (SELECT count(DISTINCT sc."ChildID") FROM "tblSchedule" sc WHERE sc."ProviderID" = p."ProviderID"
               AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(sc."StopDate", 'infinity') >= "criScheduleEffectiveDateFrom")
               AND ("criScheduleEffectiveDateTo" IS NULL OR sc."StartDate" <= "criScheduleEffectiveDateTo")),
-           p."LicCapInf"::int, p."LicCapPS"::int, p."LicCapSA"::int, p."LicCapFCC"::int,
+           p."LicCapInf", p."LicCapPS", p."LicCapSA", p."LicCapFCC",
            CASE "criGroupBy" WHEN 1 THEN 'Provider Type:' WHEN 2 THEN 'City:' WHEN 3 THEN 'Zip Code:' ELSE '' END,
            CASE "criGroupBy" WHEN 1 THEN t."ProviderType" WHEN 2 THEN p."City" WHEN 3 THEN p."ZipCode" ELSE '' END,
            p."ZipCode"
@@ -543,4 +543,51 @@ LANGUAGE sql STABLE AS $$
     FROM x
     WINDOW p AS (PARTITION BY x."ProviderID")
     ORDER BY x."ProviderName", 3
+$$;
+
+-- Non-subsidized enrollment agreement: a family's schedules in force on the date, a row a schedule line (its days,
+-- times, rates, payment and rate types, program group), with the family, parents' employers, the child's age and
+-- the provider's kinds of care (preschool, latchkey, school-age capacity). A schedule with no lines keeps one row.
+CREATE OR REPLACE FUNCTION "srptNonSubsidizedEnrollment"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
+               "FamilyAddress" text, "City" text, "State" text, "ZipCode" text, "PrimaryHomePhone" text, "PrimarySSN" text,
+               "PrimaryWorkPhone" text, "SecondarySSN" text, "SecondaryWorkPhone" text, "PrimaryEmployer" text, "PrimaryEmployerAddress" text,
+               "SecondaryEmployer" text, "SecondaryEmployerAddress" text, "AgencyName" text, "PreschoolCenters" boolean, "LatchkeyCenters" boolean,
+               "SchoolAgeCenters" boolean, "ProviderID" integer, "ProviderName" text, "ChildID" integer, "FirstName" text, "LastName" text,
+               "ChildAge" integer, "StartDate" timestamp, "StopDate" timestamp, "ScheduleDetailID" integer, "ProgramGroup" text,
+               "StartTime" timestamp, "StopTime" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean, "FullTimeRate" numeric, "PartTimeRate" numeric, "RateType" text,
+               "PaymentType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."SecondaryFirstName", f."SecondaryLastName", f."Address1", f."City",
+           f."State", f."ZipCode", f."PrimaryHomePhone", f."PrimarySSN", f."PrimaryWorkPhone", f."SecondarySSN", f."SecondaryWorkPhone",
+           pe."CompanyName", concat_ws(', ', pe."Address1", pe."City", pe."State" || ' ' || pe."ZipCode"),
+           se."CompanyName", concat_ws(', ', se."Address1", se."City", se."State" || ' ' || se."ZipCode"),
+           (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1),
+           coalesce(p."LicCapPS", '') NOT IN ('', '0'), coalesce(p."SchoolAgeOption", false), coalesce(p."LicCapSA", '') NOT IN ('', '0'),
+           p."ProviderID", p."ProviderName", c."ChildID", c."FirstName", c."LastName",
+           extract(year FROM age(coalesce("criEffectiveDate", now()), c."BirthDate"))::int, sc."StartDate", sc."StopDate",
+           sd."ScheduleDetailID", pg."ProgramGroup", sd."StartTime", sd."StopTime",
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 1),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 2),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 3),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 4),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 5),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 6),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 7),
+           sd."FullTimeRate", sd."PartTimeRate", rt."RateType", pt."PaymentType"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = sc."ScheduleID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+    LEFT JOIN "tlkpProgramGroup" pg ON pg."ProgramGroupID" = pr."ProgramGroupID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyEmployment" e WHERE e."FamilyID" = f."FamilyID" AND e."ParentTypeID" = 1 ORDER BY e."StartDate" DESC LIMIT 1) pe ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyEmployment" e WHERE e."FamilyID" = f."FamilyID" AND e."ParentTypeID" = 2 ORDER BY e."StartDate" DESC LIMIT 1) se ON true
+    WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND ("criEffectiveDate" IS NULL OR (sc."StartDate" <= "criEffectiveDate" AND coalesce(sc."StopDate", 'infinity') >= "criEffectiveDate"))
+    ORDER BY f."FamilyID", c."LastName", c."FirstName", sd."ScheduleDetailID"
 $$;

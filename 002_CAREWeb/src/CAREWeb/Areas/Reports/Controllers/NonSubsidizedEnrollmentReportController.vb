@@ -16,6 +16,7 @@ Public Class NonSubsidizedEnrollmentReportController
     Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
         MyBase.OnActionExecuting(filterContext)
         Me.ObjectName = "ChildAgingReport"
+        Me.SetSecurityInformation()
     End Sub
 
     Function Index() As ActionResult
