@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, two polio doses, an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -29,6 +29,15 @@ BEGIN
     INSERT INTO "tlnkChildImmunization" ("ChildImmunizationID", "ChildID", "ImmunizationID", "ImmunizationDate")
     SELECT m + i, kid, (SELECT max("ImmunizationID") FROM "tlkpImmunization"), d
     FROM (SELECT coalesce(max("ChildImmunizationID"), 0) m FROM "tlnkChildImmunization") x, (VALUES (1, '2022-05-01'::timestamp), (2, '2022-07-01')) v(i, d);
+    INSERT INTO "tlkpFoodProgramEligibilityStatus" ("FoodProgramEligibilityStatusID", "FoodProgramEligibilityStatus", "FoodProgramEligibilityStatusCode")
+    VALUES ((SELECT coalesce(max("FoodProgramEligibilityStatusID"), 0) + 1 FROM "tlkpFoodProgramEligibilityStatus"), 'Free __T__', 'F');
+    INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
+    VALUES ((SELECT coalesce(max("FoodProgramEligibilityID"), 0) + 1 FROM "tlkpFoodProgramEligibility"), '2026-01-31', 3, 0, 50000,
+            (SELECT max("FoodProgramEligibilityStatusID") FROM "tlkpFoodProgramEligibilityStatus"));
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeType", "WaiveFee",
+        "WaiveFoodProgramEligibility", "InitialStateMedian", "Size", "FoodProgramSize", "IncomeTotal", "FoodProgramIncomeTotal", "Rank", "Percentile")
+    VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
+            1, '2026-01-15', 1, false, false, false, 3, 3, 2400, 28800, 12, 40.5);
     UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "PrimaryLastName" = 'Fam__T__';
     UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
     UPDATE "tblProvider" SET "LicenseNoPreSchool" = 'LIC__T__', "MaximumEnrollment" = 4, "Email" = 'p__T__@example.org' WHERE "ProviderID" = prov;

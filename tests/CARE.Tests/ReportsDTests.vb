@@ -64,7 +64,8 @@ Public Class ReportsDTests
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport", "DivisionID=0&ChildID={K}&EffectiveDate=03/01/2026", "Kid{T},Kim|Fam{T},Pat|5/1/2022 12:00:00|7/1/2022 12:00:00")>
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport_CenterBased", "ProviderID={P}&StartDate=03/01/2026&StopDate=03/31/2026", "Kid{T}, Kim|3/1/2022|4|2")>
     <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
-    Public Sub J181_J184_J185_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch", "Kid{T}|Free {T}|X|A|27")>
+    Public Sub J181_J184_J185_J186_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 

@@ -591,3 +591,57 @@ LANGUAGE sql STABLE AS $$
       AND ("criEffectiveDate" IS NULL OR (sc."StartDate" <= "criEffectiveDate" AND coalesce(sc."StopDate", 'infinity') >= "criEffectiveDate"))
     ORDER BY f."FamilyID", c."LastName", c."FirstName", sd."ScheduleDetailID"
 $$;
+
+-- A family's food program eligibility status on a date: its last income record's food program size and income
+-- against the eligibility table in force (none when the record waives it or no row fits).
+CREATE OR REPLACE FUNCTION "rptdFoodEligibility"(fam integer, d timestamp)
+RETURNS SETOF "tlkpFoodProgramEligibilityStatus" LANGUAGE sql STABLE AS $$
+    SELECT s.* FROM (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = fam AND h."EffectiveDate" <= d
+                     ORDER BY h."EffectiveDate" DESC LIMIT 1) h
+    JOIN "tlkpFoodProgramEligibility" e ON e."FamilySize" = h."FoodProgramSize"
+         AND h."FoodProgramIncomeTotal" BETWEEN coalesce(e."IncomeStart", 0) AND coalesce(e."IncomeStop", 'infinity')
+         AND e."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM "tlkpFoodProgramEligibility" x WHERE x."EffectiveDate" <= d)
+    JOIN "tlkpFoodProgramEligibilityStatus" s ON s."FoodProgramEligibilityStatusID" = e."FoodProgramEligibilityStatusID"
+    WHERE NOT coalesce(h."WaiveFoodProgramEligibility", false)
+    LIMIT 1
+$$;
+
+-- Meal checklist header: the month's weekdays (up to 25), as the day of the month.
+CREATE OR REPLACE FUNCTION "srptMealChecklist_Header"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Day1" text, "Day2" text, "Day3" text, "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text,
+               "Day10" text, "Day11" text, "Day12" text, "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text,
+               "Day19" text, "Day20" text, "Day21" text, "Day22" text, "Day23" text, "Day24" text, "Day25" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d[1], d[2], d[3], d[4], d[5], d[6], d[7], d[8], d[9], d[10], d[11], d[12], d[13], d[14], d[15], d[16], d[17], d[18], d[19],
+           d[20], d[21], d[22], d[23], d[24], d[25]
+    FROM (SELECT array_agg(extract(day FROM g)::int::text ORDER BY g) d
+          FROM generate_series("criStartDate", coalesce("criStopDate", "criStartDate"), interval '1 day') g WHERE extract(isodow FROM g) < 6) x
+$$;
+
+-- Meal checklist: each child scheduled in the month with its classroom and food program eligibility, and for each of
+-- the month's weekdays (as in the header) X when the child attended, A when scheduled and absent.
+CREATE OR REPLACE FUNCTION "srptMealChecklist"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "LastName" text, "FirstName" text,
+               "FoodProgramEligibilityStatus" text, "FoodProgramEligibilityStatusCode" text, "Day1" text, "Day2" text, "Day3" text,
+               "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text, "Day10" text, "Day11" text, "Day12" text,
+               "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text, "Day19" text, "Day20" text, "Day21" text,
+               "Day22" text, "Day23" text, "Day24" text, "Day25" text)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT x.*, c."LastName", c."FirstName", e."FoodProgramEligibilityStatus", e."FoodProgramEligibilityStatusCode",
+               (SELECT array_agg(CASE WHEN EXISTS (SELECT 1 FROM "tblAttendance" a WHERE a."ChildID" = x."ChildID" AND a."ProviderID" = x."ProviderID"
+                                                   AND a."AttendanceDate"::date = g::date) THEN 'X'
+                                      WHEN g BETWEEN x."StartDate" AND coalesce(x."StopDate", g) THEN 'A' ELSE '' END ORDER BY g)
+                FROM generate_series("criStartDate", "criStopDate", interval '1 day') g WHERE extract(isodow FROM g) < 6) d
+        FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x
+        JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+        LEFT JOIN LATERAL "rptdFoodEligibility"(x."FamilyID", "criStartDate") e ON true
+        WHERE coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+    SELECT k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."LastName", k."FirstName", k."FoodProgramEligibilityStatus",
+           k."FoodProgramEligibilityStatusCode", d[1], d[2], d[3], d[4], d[5], d[6], d[7], d[8], d[9], d[10], d[11], d[12], d[13], d[14], d[15],
+           d[16], d[17], d[18], d[19], d[20], d[21], d[22], d[23], d[24], d[25]
+    FROM k
+    ORDER BY k."ProviderName", k."ClassName", k."FoodProgramEligibilityStatusCode", k."LastName", k."FirstName"
+$$;
