@@ -31,6 +31,7 @@ BEGIN
     FROM (SELECT coalesce(max("ChildImmunizationID"), 0) m FROM "tlnkChildImmunization") x, (VALUES (1, '2022-05-01'::timestamp), (2, '2022-07-01')) v(i, d);
     INSERT INTO "tlkpFoodProgramEligibilityStatus" ("FoodProgramEligibilityStatusID", "FoodProgramEligibilityStatus", "FoodProgramEligibilityStatusCode")
     VALUES ((SELECT coalesce(max("FoodProgramEligibilityStatusID"), 0) + 1 FROM "tlkpFoodProgramEligibilityStatus"), 'Free __T__', 'F');
+    DELETE FROM "tlkpFoodProgramEligibility" WHERE "EffectiveDate" = '2026-01-31';  -- an earlier test's table of that date
     INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
     VALUES ((SELECT coalesce(max("FoodProgramEligibilityID"), 0) + 1 FROM "tlkpFoodProgramEligibility"), '2026-01-31', 3, 0, 50000,
             (SELECT max("FoodProgramEligibilityStatusID") FROM "tlkpFoodProgramEligibilityStatus"));

@@ -36,10 +36,10 @@ Public Class ReportsDTests
         End Using
     End Function
 
-    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program, {K} the child, {F} the family); the file's text.</summary>
+    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program, {K} the child, {F} the family, {T} the tag); the file's text.</summary>
     Private Function Report(path As String, criteria As String) As String
         Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
-        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString()).Replace("{K}", Kid.ToString()).Replace("{F}", Fam.ToString())
+        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString()).Replace("{K}", Kid.ToString()).Replace("{F}", Fam.ToString()).Replace("{T}", T)
         Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, body))
     End Function
 
@@ -108,6 +108,16 @@ Public Class ReportsDTests
     Public Sub J203_ProjectionSummary_ActualAndRemaining()
         ' Paid 1234.56 + 550 since July; April to June remain at the schedule's full-time rate of 50 a month.
         AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|150.0000|0")
+    End Sub
+
+    <Fact>
+    Public Sub J212_ProviderPaymentRequests_SheetsPrintedBeforeCountOnlyWhenAsked()
+        ' February has an attendance sheet already: only March is requested, unless previously printed ones are included.
+        Dim criteria = "DivisionID=0&ProviderID={P}&StartMonth=2&StartYear=2026&StopMonth=3&StopYear=2026"
+        AssertPdf(Report("/Reports/ProviderPaymentRequestReport/DisplayReport", criteria), "Kim Kid{T}|Pat Fam{T}|March 2026|50.0000|CASE{T}")
+        Assert.Contains("""count"":1", Report("/Reports/ProviderPaymentRequestReport/Count", criteria))
+        Assert.Contains("""count"":2", Report("/Reports/ProviderPaymentRequestReport/Count", criteria & "&IncludePreviouslyPrinted=true"))
+        AssertPdf(Report("/Reports/ProviderPaymentRequestReport/PrintCountByProviderReport", criteria), "Provider {T}|1")
     End Sub
 
     <Fact>

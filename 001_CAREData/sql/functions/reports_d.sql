@@ -645,3 +645,125 @@ LANGUAGE sql STABLE AS $$
     FROM k
     ORDER BY k."ProviderName", k."ClassName", k."FoodProgramEligibilityStatusCode", k."LastName", k."FirstName"
 $$;
+
+-- The provider payment requests the criteria select: each schedule's months (reports-a's rptaTimeSheets) kept by the
+-- variable (1 variable schedules, 0 the others), multiple sites (1 children with more than one provider that month,
+-- 0 one), paperless (1 paperless providers, 0 the others) and previously invoiced (without it, months that have an
+-- attendance sheet already are left out) criteria.
+CREATE OR REPLACE FUNCTION "rptdPaymentRequests"(s timestamp, e timestamp, div double precision, variable double precision, prov double precision,
+    sites double precision, pstart text, pstop text, apid text, ptype double precision, fam double precision, fstart text, fstop text,
+    kid double precision, cstart text, cstop text, sch double precision, prog double precision, tsstart double precision, tsstop double precision,
+    invoiced boolean, paperless double precision)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ProgramID" integer, "MonthStart" date,
+               "MonthStop" date, "TimeSheetID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT t.* FROM "rptaTimeSheets"(s, e, div::int, prov::int, apid, 0, ptype::int, fam::int, kid::int, sch::int, prog::int, 0, pstart, pstop,
+                                     fstart, fstop, cstart, cstop, tsstart::int, tsstop::int, 0, false, false, false, 2) t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce(variable, 2) NOT IN (0, 1) OR (variable = 1) = EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = t."ScheduleID" AND d."Variable"))
+      AND (coalesce(sites, 2) NOT IN (0, 1) OR (sites = 1) = EXISTS (SELECT 1 FROM "tblSchedule" o WHERE o."ChildID" = t."ChildID"
+             AND o."ProviderID" <> t."ProviderID" AND o."StartDate" <= t."MonthStop" AND coalesce(o."StopDate", 'infinity') >= t."MonthStart"))
+      AND (coalesce(paperless, 2) NOT IN (0, 1) OR p."Paperless" = (paperless = 1))
+      AND (coalesce(invoiced, false) OR t."TimeSheetID" IS NULL)
+$$;
+
+-- Provider payment request forms: a row for each week of each request's month (weeks from Sunday), with the child,
+-- family, provider (main or mailing address: PrintAddress 2), the agency, the schedule's authorization and its
+-- regular and evening rates (full-time rate of its lines, evening lines apart) and rate types.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("ScheduleID" integer, "TimeSheetID" integer, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "ProviderType" text,
+               "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ProviderCityStateZip" text,
+               "ProviderPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyCityStateZip" text, "AgencyPhone" text, "AgencyDepartmentPhone" text, "AgencyDepartmentExtension" text, "LogoFile" text,
+               "DivisionLabel" text, "DisplayCode" text, "ParentName" text, "CaseNumber" text, "ChildFamilyID" integer, "ChildName" text,
+               "ChildLastName" text, "ChildFirstName" text, "BirthDate" timestamp, "SchoolID" text, "SeverelyHandicapped" boolean,
+               "AuthorizationStartDate" timestamp, "AuthorizationStopDate" timestamp, "Variable" boolean, "RegularDaytimeRate" numeric,
+               "RegularDaytimeRateType" text, "RegularEveningRate" numeric, "RegularEveningRateType" text, "VacationDaytimeRate" numeric,
+               "VacationDaytimeRateType" text, "VacationEveningRate" numeric, "VacationEveningRateType" text, "RegistrationFee" numeric,
+               "StartDate" timestamp, "ReportMonthYear" text, "WeekNumber" integer, "WeekNo" integer, "WeekString" text, "Barcode" text,
+               "PPRCount" bigint, "LastPage" boolean, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (SELECT * FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+                   "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+                   "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+                   "intPreviouslyInvoiced", "criPaperless")),
+    w AS (SELECT r.*, w.n, greatest(w.ws, r."MonthStart"::timestamp) ws, least(w.ws + interval '6 days', r."MonthStop"::timestamp) we
+          FROM r CROSS JOIN LATERAL (SELECT row_number() OVER (ORDER BY g)::int n, g ws
+                                      FROM generate_series(r."MonthStart" - extract(dow FROM r."MonthStart")::int, r."MonthStop", interval '7 days') g) w)
+    SELECT w."ScheduleID", w."TimeSheetID", p."ProviderID", p."ProviderName", p."ProviderAPID", pt."ProviderType",
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" || ', ' || p."MailState" || ' ' || p."MailZipCode"
+                ELSE p."City" || ', ' || p."State" || ' ' || p."ZipCode" END,
+           p."Phone", a."AgencyName", a."Address1", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone",
+           a."DepartmentPhone", a."DepartmentExtension", a."LogoFile", dv."Division", pr."DisplayCode",
+           f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."CaseNumber", f."FamilyID", c."FirstName" || ' ' || c."LastName", c."LastName",
+           c."FirstName", c."BirthDate", c."CaseNumber", false, sc."StartDate", sc."StopDate",
+           EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = sc."ScheduleID" AND d."Variable"),
+           rd."FullTimeRate", rd."RateType", re."FullTimeRate", re."RateType", rd."FullTimeRate", rd."RateType", re."FullTimeRate", re."RateType",
+           NULL::numeric, w."MonthStart"::timestamp, to_char(w."MonthStart", 'FMMonth YYYY'), w.n, w.n,
+           to_char(w.ws, 'MM/DD') || ' - ' || to_char(w.we, 'MM/DD'), '*' || w."ScheduleID" || '-' || to_char(w."MonthStart", 'YYYYMM') || '*',
+           (SELECT count(*) FROM r), w.n = max(w.n) OVER (PARTITION BY w."ScheduleID", w."MonthStart"), NULL::bytea
+    FROM w
+    JOIN "tblProvider" p ON p."ProviderID" = w."ProviderID"
+    JOIN "tblSchedule" sc ON sc."ScheduleID" = w."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = w."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = w."FamilyID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpDivision" dv ON dv."DivisionID" = f."DivisionID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = w."ProgramID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT d."FullTimeRate", t."RateType" FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = d."RateTypeID"
+                       WHERE d."ScheduleID" = sc."ScheduleID" AND NOT d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) rd ON true
+    LEFT JOIN LATERAL (SELECT d."FullTimeRate", t."RateType" FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = d."RateTypeID"
+                       WHERE d."ScheduleID" = sc."ScheduleID" AND d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) re ON true
+    ORDER BY p."ProviderName", c."LastName", c."FirstName", w."MonthStart", w.n
+$$;
+
+-- The number of payment requests (schedule months) the criteria select.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest_Count"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("Count" bigint) LANGUAGE sql STABLE AS $$
+    SELECT count(*) FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+        "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+        "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+        "intPreviouslyInvoiced", "criPaperless")
+$$;
+
+-- The payment requests the criteria select, counted by provider.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest_CountByProvider"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ScheduleCount" bigint) LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderID", p."ProviderName", count(*)
+    FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+        "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+        "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+        "intPreviouslyInvoiced", "criPaperless") r
+    JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    GROUP BY p."ProviderID", p."ProviderName"
+    ORDER BY p."ProviderName"
+$$;
