@@ -121,6 +121,16 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J183_IndependentContractors_TotalAgainstMinimum()
+        ' Paid 1234.56 + 550 in 2026: listed over a minimum of 1700, not over 2000; the export prints the same in capitals.
+        Dim criteria = "DivisionID=0&StartDate=01/01/2026&StopDate=12/31/2026&ReportDate=12/31/2026&MinimumPaymentAmount="
+        AssertPdf(Report("/Reports/IndependentContractorReport/DisplayReport", criteria & "1700"), "Provider {T}|Payee {T}|99-{T}|1784.5600|12/31/2026")
+        Assert.Contains("99-" & T.ToUpper() & ",PAYEE " & T.ToUpper() & ",1 MAIN ST,TOWN" & T.ToUpper() & ",CA,95000,20260201,1784.5600,N",
+                        Report("/Reports/IndependentContractorReport/Export", criteria & "1700"))
+        Assert.DoesNotContain("Payee " & T, Report("/Reports/IndependentContractorReport/DisplayReport", criteria & "2000"))
+    End Sub
+
+    <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")

@@ -767,3 +767,68 @@ RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ScheduleCount" bigint
     GROUP BY p."ProviderID", p."ProviderName"
     ORDER BY p."ProviderName"
 $$;
+
+-- Independent contractor report header: the agency (the report runs it with no criteria).
+CREATE OR REPLACE FUNCTION "srptIndependentContractors"()
+RETURNS TABLE ("AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "AgencyPhone" text,
+               "AgencyExtension" text, "FederalIDNumber" text, "EmployerAccountNumber" text, "Contact" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."Extension",
+           a."FederalIDNumber", a."EmployerAccountNumber", a."Contact"
+    FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1
+$$;
+
+-- The independent contractors paid in the dates: providers of the types (a comma list) and classification, reported
+-- as independent contractors (ICReport 1; 0 the others; 2 all), whose payments (current ledger, or the archive for
+-- DataSource 2; garnishments left out when asked) reach the minimum, with the total and the first payment's date as
+-- the contract date; the contract is ongoing while the provider has a schedule past the stop date.
+CREATE OR REPLACE FUNCTION "rptdIndependentContractors"(div double precision, types text, minpay numeric, s timestamp, e timestamp,
+    ic double precision, src double precision, cls double precision, nogarn boolean)
+RETURNS TABLE ("ProviderID" integer, "ProviderTotal" numeric, "ContractDate" timestamp, "OngoingContract" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT l."ProviderID", sum(l."Total"), min(l."StartDate"),
+           EXISTS (SELECT 1 FROM "tblSchedule" sc WHERE sc."ProviderID" = l."ProviderID" AND coalesce(sc."StopDate", 'infinity') > coalesce(e, now()))
+    FROM "rptdLedger"(src) l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce(s, '-infinity') AND coalesce(e, 'infinity')
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(types, '') = '' OR p."ProviderTypeID"::text = ANY (string_to_array(replace(types, ' ', ''), ',')))
+      AND (coalesce(cls, 0) = 0 OR p."ProviderClassificationID" = cls)
+      AND (coalesce(ic, 2) NOT IN (0, 1) OR p."ICReport" = (ic = 1))
+      AND NOT (coalesce(nogarn, false) AND l."ProviderGarnishmentID" IS NOT NULL)
+    GROUP BY l."ProviderID"
+    HAVING sum(l."Total") >= coalesce(minpay, 0)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptIndependentContractors_Prov"("criDivisionID" double precision DEFAULT 0, "criProviderTypeIDs" text DEFAULT NULL,
+    "criMinPaymentAmount" numeric DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criICReport" double precision DEFAULT 2, "criDataSource" double precision DEFAULT 1, "criClassificationID" double precision DEFAULT 0,
+    "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("ProviderName" text, "PayeeName" text, "TaxID" text, "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "ContractDate" timestamp, "ProviderTotal" numeric, "OngoingContract" text, "DenialDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."PayeeName", p."TaxID", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode",
+           coalesce(p."ContractDate", x."ContractDate"), x."ProviderTotal", CASE WHEN x."OngoingContract" THEN 'Yes' ELSE 'No' END, p."DenialDate"
+    FROM "rptdIndependentContractors"("criDivisionID", "criProviderTypeIDs", "criMinPaymentAmount", "criStartDate", "criStopDate", "criICReport",
+                                      "criDataSource", "criClassificationID", "criExcludeGarnishments") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY p."ProviderName"
+$$;
+
+-- The same contractors as the text export's lines (the agency's federal ID and account, then the contractor).
+CREATE OR REPLACE FUNCTION "srptIndependentContractors_Export"("criDivisionID" double precision DEFAULT 0, "criProviderTypeIDs" text DEFAULT NULL,
+    "criMinPaymentAmount" numeric DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criICReport" double precision DEFAULT 2, "criDataSource" double precision DEFAULT 1, "criClassificationID" double precision DEFAULT 0,
+    "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("FederalIDNumber" text, "EmployerAccountNumber" text, "TaxID" text, "PayeeName" text, "Address" text, "City" text, "State" text,
+               "ZipCode" text, "ContractDate" text, "ProviderTotal" numeric, "OngoingContract" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."FederalIDNumber", a."EmployerAccountNumber", p."TaxID", coalesce(p."PayeeName", p."ProviderName"), p."Address1", p."City", p."State",
+           p."ZipCode", to_char(coalesce(p."ContractDate", x."ContractDate"), 'YYYYMMDD'), x."ProviderTotal", CASE WHEN x."OngoingContract" THEN 'Y' ELSE 'N' END
+    FROM "rptdIndependentContractors"("criDivisionID", "criProviderTypeIDs", "criMinPaymentAmount", "criStartDate", "criStopDate", "criICReport",
+                                      "criDataSource", "criClassificationID", "criExcludeGarnishments") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY p."ProviderName"
+$$;
