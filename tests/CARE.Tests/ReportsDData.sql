@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -39,6 +39,11 @@ BEGIN
         "WaiveFoodProgramEligibility", "InitialStateMedian", "Size", "FoodProgramSize", "IncomeTotal", "FoodProgramIncomeTotal", "Rank", "Percentile")
     VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
             1, '2026-01-15', 1, false, false, false, 3, 3, 2400, 28800, 12, 40.5);
+    INSERT INTO "tlkpStatus" ("StatusID", "Status", "StatusCode", "RedFlag", "StatusInactive")
+    VALUES ((SELECT coalesce(max("StatusID"), 0) + 1 FROM "tlkpStatus"), 'Pending __T__', 'PD__T__', false, false);
+    INSERT INTO "tlnkFamilyStatus" ("FamilyStatusID", "FamilyID", "StatusID", "StatusStartDate", "StatusStopDate")
+    VALUES ((SELECT coalesce(max("FamilyStatusID"), 0) + 1 FROM "tlnkFamilyStatus"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
+            (SELECT max("StatusID") FROM "tlkpStatus"), '2026-01-05', '2026-01-25');
     UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "PrimaryLastName" = 'Fam__T__';
     UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
     UPDATE "tblProvider" SET "LicenseNoPreSchool" = 'LIC__T__', "MaximumEnrollment" = 4, "Email" = 'p__T__@example.org' WHERE "ProviderID" = prov;

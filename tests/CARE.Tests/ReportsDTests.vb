@@ -131,6 +131,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J198_PendingCases_DaysPendingAndStatusFilter()
+        ' Received 2026-01-05, completed 2026-01-25: 20 days; not listed among the applications still pending.
+        Dim criteria = "DivisionID=0&StatusCode=PD{T}&StartDate=01/01/2026&StopDate=01/31/2026"
+        AssertPdf(Report("/Reports/PendingCasesReport/DisplayReport", criteria), "Fam{T}, Pat|CASE{T}|Program {T}|Completed|20")
+        Assert.DoesNotContain("CASE" & T, Report("/Reports/PendingCasesReport/DisplayReport", criteria & "&ApplicationStatus=1"))
+    End Sub
+
+    <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")

@@ -832,3 +832,31 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     ORDER BY p."ProviderName"
 $$;
+
+-- Pending cases: each family status of the status code (the application, received on the status's start and
+-- completed on its stop) received in the dates; ApplicationStatus 1 those still open, 2 those completed, else all.
+-- Days pending run to the completion, or to today while open.
+CREATE OR REPLACE FUNCTION "srptPendingCases"("criFamilyID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criStatusCode" text DEFAULT '98', "criApplicationStatus" double precision DEFAULT 0,
+    "criApplicationDateFrom" timestamp DEFAULT NULL, "criApplicationDateTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("CaseNumber" text, "FamilyID" integer, "PrimaryParentName" text, "ProgramName" text, "ApplicationReceivedDate" timestamp,
+               "CompletedDate" timestamp, "DaysPending" integer, "ApplicationStatus" text, "SpecialistID" integer, "SpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."CaseNumber", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName",
+           (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM "tblChild" c JOIN "tlnkChildProgram" cp ON cp."ChildID" = c."ChildID"
+            JOIN "tblProgram" pr ON pr."ProgramID" = cp."ProgramID" WHERE c."FamilyID" = f."FamilyID"),
+           fs."StatusStartDate", fs."StatusStopDate", (coalesce(fs."StatusStopDate", now())::date - fs."StatusStartDate"::date),
+           CASE WHEN fs."StatusStopDate" IS NULL THEN 'Pending' ELSE 'Completed' END, sp."SpecialistID", sp."FirstName" || ' ' || sp."LastName"
+    FROM "tlnkFamilyStatus" fs
+    JOIN "tlkpStatus" st ON st."StatusID" = fs."StatusID"
+    JOIN "tblFamily" f ON f."FamilyID" = fs."FamilyID"
+    LEFT JOIN LATERAL (SELECT s.* FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" s ON s."SpecialistID" = x."SpecialistID"
+                       WHERE x."FamilyID" = f."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE st."StatusCode" = coalesce("criStatusCode", '98')
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = f."FamilyID" AND x."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criApplicationStatus", 0) NOT IN (1, 2) OR (fs."StatusStopDate" IS NULL) = ("criApplicationStatus" = 1))
+      AND fs."StatusStartDate"::date BETWEEN coalesce("criApplicationDateFrom", '-infinity') AND coalesce("criApplicationDateTo", 'infinity')
+    ORDER BY 8, sp."LastName", fs."StatusStartDate"
+$$;
