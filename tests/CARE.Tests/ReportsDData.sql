@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, the income record's wages of 2400 in two calculation lines (1,500 and 900), a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -39,6 +39,18 @@ BEGIN
         "WaiveFoodProgramEligibility", "InitialStateMedian", "Size", "FoodProgramSize", "IncomeTotal", "FoodProgramIncomeTotal", "Rank", "Percentile")
     VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
             1, '2026-01-15', 1, false, false, false, 3, 3, 2400, 28800, 12, 40.5);
+    INSERT INTO "tlkpIncomeSource" ("IncomeSourceID", "IncomeSource", "ApplyToSubsidy", "ApplyToFoodProgram")
+    VALUES ((SELECT coalesce(max("IncomeSourceID"), 0) + 1 FROM "tlkpIncomeSource"), 'Wages __T__', true, true);
+    INSERT INTO "tsysIncomePeriod" ("ID", "IncomePeriod", "IncomeMultiplier") VALUES ((SELECT coalesce(max("ID"), 0) + 1 FROM "tsysIncomePeriod"), 'Monthly __T__', 1);
+    INSERT INTO "tlnkFamilyIncome" ("FamilyIncomeID", "IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberName", "IncomeDescription")
+    VALUES ((SELECT coalesce(max("FamilyIncomeID"), 0) + 1 FROM "tlnkFamilyIncome"), (SELECT max("IncomeFeeID") FROM "tblFamilyIncomeFeeHistory"),
+            (SELECT max("IncomeSourceID") FROM "tlkpIncomeSource"), 2400, 'Pat Fam__T__', 'Job __T__');
+    INSERT INTO "tlnkFamilyIncomeCalculation" ("FamilyIncomeCalculationID", "FamilyIncomeID", "IncomeCalculationMethod")
+    VALUES ((SELECT coalesce(max("FamilyIncomeCalculationID"), 0) + 1 FROM "tlnkFamilyIncomeCalculation"), (SELECT max("FamilyIncomeID") FROM "tlnkFamilyIncome"), 1);
+    INSERT INTO "tlnkFamilyIncomeCalculationDetail" ("FamilyIncomeCalculationDetailID", "FamilyIncomeCalculationID", "CalcTotalAmount", "IncomePayPeriod",
+        "IncomePayPeriodMultiplier", "IncomeDescription")
+    SELECT m + i, (SELECT max("FamilyIncomeCalculationID") FROM "tlnkFamilyIncomeCalculation"), a, (SELECT max("ID") FROM "tsysIncomePeriod"), 1, 'Pay ' || i || ' __T__'
+    FROM (SELECT coalesce(max("FamilyIncomeCalculationDetailID"), 0) m FROM "tlnkFamilyIncomeCalculationDetail") x, (VALUES (1, 1500), (2, 900)) v(i, a);
     INSERT INTO "tlkpStatus" ("StatusID", "Status", "StatusCode", "RedFlag", "StatusInactive")
     VALUES ((SELECT coalesce(max("StatusID"), 0) + 1 FROM "tlkpStatus"), 'Pending __T__', 'PD__T__', false, false);
     INSERT INTO "tlnkFamilyStatus" ("FamilyStatusID", "FamilyID", "StatusID", "StatusStartDate", "StatusStopDate")

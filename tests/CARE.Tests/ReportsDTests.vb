@@ -139,6 +139,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J182_IncomeCalculationSheet_FromTheFormAndFromTheFamily()
+        Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
+        Dim texts = "Pat Fam{T}|Wages {T}|Description: Pay 1 {T}|Amount: $1,500.00|Amount: $900.00|$2,400.00"
+        AssertPdf(Report("/Reports/IncomeCalculationSheetReport/DisplayReport", "IncomeFeeID=" & income), texts)
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, "/Reports/IncomeCalculationSheetReport/DisplayReport2?incomeFeeID=" & income, Nothing)), texts)
+    End Sub
+
+    <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")

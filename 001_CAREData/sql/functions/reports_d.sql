@@ -860,3 +860,47 @@ LANGUAGE sql STABLE AS $$
       AND fs."StatusStartDate"::date BETWEEN coalesce("criApplicationDateFrom", '-infinity') AND coalesce("criApplicationDateTo", 'infinity')
     ORDER BY 8, sp."LastName", fs."StatusStartDate"
 $$;
+
+-- Family income calculation sheet of an income record: each income of it (source, member, amount, method) with
+-- the lines that calculate it (pay period, multiplier, weekly hours, amount; MaxRowID counts them), and the
+-- record's totals, size, rank, percentile, the fees of the fee table in force for the family's size and income
+-- (FamilyFeeType 0 both, 1 full time, 2 part time) and its food program eligibility.
+CREATE OR REPLACE FUNCTION "srptIncomeCalculationSheet_carenet"("criIncomeFeeID" double precision DEFAULT 0,
+    "criFamilyFeeSchedule" double precision DEFAULT NULL)
+RETURNS TABLE ("IncomeFeeID" integer, "FamilyID" integer, "PrimaryParent" text, "SecondaryParent" text, "EffectiveDate" timestamp,
+               "FoodProgramCertDate" timestamp, "FamilyFeeEffectiveDate" timestamp, "IncomeAssessment" integer, "IncomeAssessmentDescription" text,
+               "FamilyFeeTypeID" integer, "FamilyFeeType" text, "FamilyFeeSchedule" text, "StateMedian" numeric, "IncomeTotal" numeric,
+               "FoodProgramIncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FTFee" numeric, "PTFee" numeric,
+               "WaiveFee" boolean, "FoodProgramSize" integer, "WaiveFoodProgramEligibility" boolean, "FoodProgramEligibilityStatus" text,
+               "FamilyIncomeID" integer, "IncomeSource" text, "FamilyMemberName" text, "IncomeAmount" numeric, "IncomeCalculationMethod" text,
+               "MaxRowID" bigint, "IncomeDescription" text, "IncomePayPeriod" text, "IncomePayPeriodMultiplierString" text,
+               "CalcWeeklyHoursString" text, "CalcTotalAmount" numeric, "CalcTotalAmountString" text)
+LANGUAGE sql STABLE AS $$
+    SELECT h."IncomeFeeID", h."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           h."EffectiveDate", h."FoodProgramCertDate", h."FamilyFeeEffectiveDate", h."IncomeAssessment", ia."IncomeAssessment",
+           h."FamilyFeeType"::int, CASE h."FamilyFeeType" WHEN 0 THEN 'Full Time and Part Time' WHEN 1 THEN 'Full Time' WHEN 2 THEN 'Part Time' END,
+           coalesce("criFamilyFeeSchedule", f."FamilyFeeSchedule")::text, NULL::numeric, h."IncomeTotal", h."FoodProgramIncomeTotal", h."Size"::int,
+           h."Rank", h."Percentile", fee."FTFee", fee."PTFee", h."WaiveFee", h."FoodProgramSize"::int, h."WaiveFoodProgramEligibility",
+           (SELECT e."FoodProgramEligibilityStatus" FROM "rptdFoodEligibility"(h."FamilyID", h."EffectiveDate") e),
+           i."FamilyIncomeID", src."IncomeSource", i."FamilyMemberName", i."IncomeAmount", m."Description",
+           count(d."FamilyIncomeCalculationDetailID") OVER (PARTITION BY i."FamilyIncomeID"),
+           coalesce(d."IncomeDescription", i."IncomeDescription"), pp."IncomePeriod",
+           trim(to_char(coalesce(d."IncomePayPeriodMultiplier", i."IncomePayPeriodMultiplier"), 'FM999,990.00')),
+           trim(to_char(d."CalcWeeklyHours", 'FM990.00')), coalesce(d."CalcTotalAmount", i."CalcTotalAmount1"),
+           trim(to_char(coalesce(d."CalcTotalAmount", i."CalcTotalAmount1"), 'FM$999,999,990.00'))
+    FROM "tblFamilyIncomeFeeHistory" h
+    JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+    LEFT JOIN "tlkpIncomeAssessment" ia ON ia."IncomeAssessmentID" = h."IncomeAssessment"
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                         AND x."EffectiveDate" <= coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate")
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+    LEFT JOIN "tlnkFamilyIncome" i ON i."IncomeFeeID" = h."IncomeFeeID"
+    LEFT JOIN "tlkpIncomeSource" src ON src."IncomeSourceID" = i."IncomeSourceID"
+    LEFT JOIN "tlnkFamilyIncomeCalculation" c ON c."FamilyIncomeID" = i."FamilyIncomeID"
+    LEFT JOIN "tsysIncomeCalculationMethod" m ON m."ID" = coalesce(c."IncomeCalculationMethod", i."IncomeCalculationMethod")
+    LEFT JOIN "tlnkFamilyIncomeCalculationDetail" d ON d."FamilyIncomeCalculationID" = c."FamilyIncomeCalculationID"
+    LEFT JOIN "tsysIncomePeriod" pp ON pp."ID" = coalesce(d."IncomePayPeriod", i."IncomePayPeriod")
+    WHERE h."IncomeFeeID" = "criIncomeFeeID"
+    ORDER BY i."FamilyIncomeID", d."FamilyIncomeCalculationDetailID"
+$$;
