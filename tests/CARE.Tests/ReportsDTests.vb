@@ -147,6 +147,12 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J200_PreviewAReportClassByName()
+        AssertPdf(Report("/Reports/PreviewReport/DisplayReport", "ReportName=AttendanceSheetReport_Calendar"), "ENROLLMENT/ATTENDANCE AGREEMENT")
+        Assert.Contains("NoSuchReport not found!", Report("/Reports/PreviewReport/DisplayReport", "ReportName=NoSuchReport"))
+    End Sub
+
+    <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")

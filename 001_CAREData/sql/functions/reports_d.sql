@@ -904,3 +904,9 @@ LANGUAGE sql STABLE AS $$
     WHERE h."IncomeFeeID" = "criIncomeFeeID"
     ORDER BY i."FamilyIncomeID", d."FamilyIncomeCalculationDetailID"
 $$;
+
+-- The preview's template data: one row naming the report that the developer previews.
+CREATE OR REPLACE FUNCTION "srptTemporaryTemplate"("criReportID" integer DEFAULT 1, "criReportName" text DEFAULT NULL)
+RETURNS TABLE ("ReportID" integer, "ReportName" text) LANGUAGE sql IMMUTABLE AS $$
+    SELECT "criReportID", "criReportName"
+$$;
