@@ -152,6 +152,24 @@ Public Class ReportsDTests
         Assert.Contains("NoSuchReport not found!", Report("/Reports/PreviewReport/DisplayReport", "ReportName=NoSuchReport"))
     End Sub
 
+    <Theory>
+    <InlineData("DisplayReport", "&ReportFormat=1", "Payee {T}|Kid{T}, Kim|CASE{T}|Sam Spec{T}|300.0000")>
+    <InlineData("DisplayReport", "&ReportFormat=3", "Payee {T}|Kid{T}, Kim|Q{T}|60.0000")>
+    <InlineData("DisplayReport", "&ReportFormat=5", "300.0000|1")>
+    <InlineData("DisplayPreVoucherDuplicateReport", "", "Provider {T}|Kid{T}, Kim|7002|3/1/2026")>
+    <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|Missing department, Missing GL")>
+    Public Sub J201_PreVoucherReportsOfTheQueue(action As String, format As String, texts As String)
+        ' One payment of 5 units at 60 waits for March, which voucher 7002 pays already; its program has no GL data.
+        AssertPdf(Report("/Reports/PreVoucherReport/" & action, "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
+                         "&OnHold=2&SortBy=0&ProviderPageBreak=false" & format), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
+        AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
+        Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
+    End Sub
+
     <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.

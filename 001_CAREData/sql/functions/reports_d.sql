@@ -910,3 +910,160 @@ CREATE OR REPLACE FUNCTION "srptTemporaryTemplate"("criReportID" integer DEFAULT
 RETURNS TABLE ("ReportID" integer, "ReportName" text) LANGUAGE sql IMMUTABLE AS $$
     SELECT "criReportID", "criReportName"
 $$;
+
+-- Payments awaiting a voucher (tblProviderPaymentQueue) that the pre-voucher criteria select: control numbers, service
+-- month, submission dates, program and group, provider, APID, type, method of payment (1 check, 2 direct deposit),
+-- child, family, specialist, user, PayFamily, FixedPayments and OnHold (1 only, 0 none, else all).
+CREATE OR REPLACE FUNCTION "rptdQueue"(div double precision, cnfrom text, cnto text, sfrom timestamp, sto timestamp, dfrom timestamp, dto timestamp,
+    prog double precision, pg double precision, prov double precision, apid text, ptype double precision, method double precision,
+    kid double precision, fam double precision, spec double precision, usr double precision, payfam double precision, fixed double precision,
+    hold double precision)
+RETURNS SETOF "tblProviderPaymentQueue" LANGUAGE sql STABLE AS $$
+    SELECT q.* FROM "tblProviderPaymentQueue" q
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleDetailID" = q."ScheduleDetailID"
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (cnfrom IS NULL OR q."ControlNumber" >= cnfrom) AND (cnto IS NULL OR q."ControlNumber" <= cnto)
+      AND (sfrom IS NULL OR q."StopDate" >= sfrom) AND (sto IS NULL OR q."StartDate" <= sto)
+      AND q."QueueSubmissionDate"::date BETWEEN coalesce(dfrom, '-infinity') AND coalesce(dto, 'infinity')
+      AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = q."ProgramID" AND g."ProgramGroupID" = pg))
+      AND (coalesce(prov, 0) = 0 OR q."ProviderID" = prov) AND (coalesce(apid, '') = '' OR p."ProviderAPID" = apid)
+      AND (coalesce(ptype, 0) = 0 OR p."ProviderTypeID" = ptype)
+      AND (coalesce(method, 0) NOT IN (1, 2) OR coalesce(p."DirectDeposit", false) = (method = 2))
+      AND (coalesce(kid, 0) = 0 OR q."ChildID" = kid) AND (coalesce(fam, 0) = 0 OR q."FamilyID" = fam)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = q."FamilyID" AND x."SpecialistID" = spec))
+      AND (coalesce(usr, 0) = 0 OR q."UserID" = usr)
+      AND (coalesce(payfam, 2) NOT IN (0, 1) OR q."PayFamily" = (payfam = 1))
+      AND (coalesce(fixed, 2) NOT IN (0, 1) OR coalesce(sd."FixedFee", false) = (fixed = 1))
+      AND (coalesce(hold, 2) NOT IN (0, 1) OR q."OnHold" = (hold = 1))
+$$;
+
+-- The pre-voucher: each queued payment with its program, payee (the provider, or the family when paid to the
+-- family), provider, child (age at the service start), case, family's primary specialist and control number; the
+-- number of providers in all. SortBy 1 by payee, else by provider.
+CREATE OR REPLACE FUNCTION "srptPreVoucher"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "ScheduleID" integer, "ControlNumber" text, "StartDate" timestamp, "StopDate" timestamp,
+               "Month" integer, "Year" integer, "PaymentType" text, "CareTime" text, "RateType" text, "Rate" numeric, "Units" numeric,
+               "Total" numeric, "PayWho" text, "PayeeID" integer, "Payee" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text,
+               "ProviderType" text, "ProviderCount" bigint, "ChildID" integer, "ChildName" text, "ChildAge" integer, "CaseNumber" text,
+               "FamilyID" integer, "SpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    WITH q AS (SELECT * FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo",
+                   "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
+                   "criProviderTypeID", "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+                   "criFixedPayments", "criOnHold"))
+    SELECT q."ProgramID", pr."ProgramName", q."ScheduleID", q."ControlNumber", q."StartDate", q."StopDate", extract(month FROM q."StartDate")::int,
+           extract(year FROM q."StartDate")::int, pt."PaymentType", ct."CareTime", rt."RateType", q."Rate", q."Units", q."Total",
+           CASE WHEN q."PayFamily" THEN 'Family' ELSE 'Provider' END, CASE WHEN q."PayFamily" THEN q."FamilyID" ELSE q."ProviderID" END,
+           CASE WHEN q."PayFamily" THEN f."PrimaryFirstName" || ' ' || f."PrimaryLastName" ELSE coalesce(p."PayeeName", p."ProviderName") END,
+           q."ProviderID", p."ProviderName", p."ProviderAPID", ty."ProviderType", (SELECT count(DISTINCT x."ProviderID") FROM q x),
+           q."ChildID", c."LastName" || ', ' || c."FirstName", extract(year FROM age(q."StartDate", c."BirthDate"))::int, f."CaseNumber",
+           q."FamilyID", (SELECT s."FirstName" || ' ' || s."LastName" FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" s ON s."SpecialistID" = x."SpecialistID"
+                          WHERE x."FamilyID" = q."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1)
+    FROM q
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = q."PaymentTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = q."CareTimeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = q."RateTypeID"
+    ORDER BY pr."ProgramName", CASE WHEN "criSortBy" = 1 THEN coalesce(p."PayeeName", p."ProviderName") END, p."ProviderName", c."LastName", q."StartDate"
+$$;
+
+-- The pre-voucher's grand total and its number of providers.
+CREATE OR REPLACE FUNCTION "srptPreVoucher_GrandTotal"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("GrandTotals" numeric, "ProviderCount" bigint) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(q."Total"), 0), count(DISTINCT q."ProviderID")
+    FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                     "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                     "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+$$;
+
+-- Queued payments that would duplicate a payment made already: the same child and provider, dates that overlap a
+-- payment of the ledger that is not void, with that payment's batch and voucher.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentQueue_DuplicatePayment"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text,
+               "BatchID" integer, "VoucherID" integer, "VoidText" text)
+LANGUAGE sql STABLE AS $$
+    SELECT q."StartDate", q."StopDate", q."ProviderID", p."ProviderName", q."ChildID", c."LastName" || ', ' || c."FirstName", l."BatchID",
+           l."VoucherID", CASE WHEN l."Void" THEN 'Void' ELSE '' END
+    FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                     "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                     "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+    JOIN "tblAPLedger" l ON l."ChildID" = q."ChildID" AND l."ProviderID" = q."ProviderID" AND NOT l."Void"
+         AND l."StartDate" <= q."StopDate" AND l."StopDate" >= q."StartDate"
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+    ORDER BY p."ProviderName", c."LastName", q."StartDate"
+$$;
+
+-- Queued payments the voucher export can't take: the provider has no APID, or the program no department, GL number
+-- or cost center; each with what is missing.
+CREATE OR REPLACE FUNCTION "spVoucherExport_PreVoucherError"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "VendorCode" text,
+               "Department" text, "GLNumber" text, "CostCenter" text, "Error" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (
+        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", p."ProviderAPID", p."ProviderAPID" vc,
+               pr."Department", pr."GLNumber", pr."CostCenter",
+               concat_ws(', ', CASE WHEN coalesce(p."ProviderAPID", '') = '' THEN 'Missing provider APID' END,
+                         CASE WHEN coalesce(pr."Department", '') = '' THEN 'Missing department' END,
+                         CASE WHEN coalesce(pr."GLNumber", '') = '' THEN 'Missing GL number' END,
+                         CASE WHEN coalesce(pr."CostCenter", '') = '' THEN 'Missing cost center' END) err
+        FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                         "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+        JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+        JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID") x
+    WHERE x.err <> ''
+    ORDER BY 4, 2
+$$;
+
+-- The payment entry's pre-voucher: the user's own queued payments, with the last voucher number used for the child.
+CREATE OR REPLACE FUNCTION "srptPreVoucherTS"("criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "ScheduleID" integer, "ControlNumber" text, "StartDate" timestamp, "StopDate" timestamp,
+               "PaymentType" text, "CareTime" text, "RateType" text, "Rate" numeric, "Units" numeric, "Total" numeric, "LastInVoucher" integer,
+               "PayWho" text, "PayeeID" integer, "Payee" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "FamilyID" integer,
+               "CaseNumber" text, "ChildID" integer, "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProgramID", x."ProgramName", x."ScheduleID", x."ControlNumber", x."StartDate", x."StopDate", x."PaymentType", x."CareTime",
+           x."RateType", x."Rate", x."Units", x."Total",
+           (SELECT max(l."VoucherID") FROM "tblAPLedger" l WHERE l."ChildID" = x."ChildID" AND l."ProviderID" = x."ProviderID"),
+           x."PayWho", x."PayeeID", x."Payee", x."ProviderID", x."ProviderName", x."ProviderAPID", x."FamilyID", x."CaseNumber", x."ChildID",
+           c."FirstName", c."LastName"
+    FROM "srptPreVoucher"("criUserID" => coalesce("criUserID", -1)) x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+$$;
