@@ -22,7 +22,8 @@ Public Class SignInTest
         Assert.Contains("You have entered an invalid or inactive user name or password", refused)
         Assert.DoesNotContain("<h2>Dashboard</h2>", refused)
 
-        Dim dashboard = Site.Fetch(cookies, "/Authentication/Login", SiteFixture.SignInForm(login, SiteFixture.AdminPassword))
+        ' A user has one session: signing in again ends the shared one, so this sign-in takes its place.
+        Dim dashboard = Site.Fetch(Site.Cookies, "/Authentication/Login", SiteFixture.SignInForm(login, SiteFixture.AdminPassword))
         Assert.Contains("<h2>Dashboard</h2>", dashboard)
         ' The expired licence hides every menu but Utilities, and there leaves Security.
         Assert.Contains(">Security</a>", dashboard)
