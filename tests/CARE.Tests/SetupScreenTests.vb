@@ -39,7 +39,7 @@ Public Class SetupScreenTests
     <InlineData("Employer")>
     <InlineData("Ethnicity")>
     <InlineData("FamilyFeeDescription")>
-    <InlineData("FamilyFeeSchedule")>
+    <InlineData("FamilyFeeSchedule", "FamilyFeeDescription")>
     <InlineData("FamilyMember")>
     <InlineData("FamilyNOACategory")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
@@ -99,11 +99,20 @@ Public Class SetupScreenTests
     <InlineData("VendorType")>
     <InlineData("ZipCodeGroup")>
     <InlineData("ZipCodeGroupZipCode")>
-    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String)
+    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing)
         Dim path = "/Setup/" & screen
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
         Dim add = Site.GetPage(path & "/Add")
-        Dim created = Site.Post(FormAction(add), Filled(add, tag, tag))
+        Dim fields = Filled(add, tag, tag)
+        Dim parentId As String = Nothing
+        If parent IsNot Nothing Then
+            ' A row that the screen lists only with its parent (joined in the list's query) gets a new parent row.
+            Dim parentAdd = Site.GetPage("/Setup/" & parent & "/Add")
+            Dim parentCreated = Site.Post(FormAction(parentAdd), Filled(parentAdd, tag, tag))
+            parentId = Regex.Match(parentCreated, "/Setup/" & parent & "/Edit/(\d+)\?").Groups(1).Value
+            fields(Array.IndexOf(fields, parent & "ID") + 1) = parentId
+        End If
+        Dim created = Site.Post(FormAction(add), fields)
         Dim id = Regex.Match(created, path & "/Edit/(\d+)\?").Groups(1).Value
         Assert.True(id <> "", "Create did not show the new row: " & created)
         Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(path))
@@ -116,6 +125,7 @@ Public Class SetupScreenTests
 
         Assert.Contains("successfully deleted", Site.Post(path & "/Delete/" & id))
         Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(path))
+        If parent IsNot Nothing Then Site.Post("/Setup/" & parent & "/Delete/" & parentId)
     End Sub
 
     <Fact>
