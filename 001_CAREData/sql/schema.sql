@@ -5114,3 +5114,22 @@ CREATE TABLE IF NOT EXISTS "tblFamilyFeeStatementSetting" (
     "RemittanceState" text,
     "RemittanceZip" text
 );
+-- As SQL Server moves an identity past a key inserted explicitly, each identity sequence moves past the keys that
+-- rows take (the code gives some keys itself, e.g. from spGetNextID), so the keys the database gives next are free.
+CREATE FUNCTION "IdentityPastKey"() RETURNS trigger LANGUAGE plpgsql AS $$
+DECLARE
+    seq text := pg_get_serial_sequence(quote_ident(TG_TABLE_NAME), TG_ARGV[0]);
+    k bigint;
+BEGIN
+    EXECUTE format('SELECT ($1).%I', TG_ARGV[0]) INTO k USING NEW;
+    IF k IS NOT NULL THEN PERFORM setval(seq, greatest(k, nextval(seq))); END IF;
+    RETURN NULL;
+END
+$$;
+DO $$DECLARE c record; BEGIN
+    FOR c IN SELECT table_name, column_name FROM information_schema.columns
+             WHERE table_schema = current_schema() AND is_identity = 'YES' LOOP
+        EXECUTE format('CREATE TRIGGER %I AFTER INSERT ON %I FOR EACH ROW EXECUTE FUNCTION "IdentityPastKey"(%L)',
+                       c.table_name || '_IdentityPastKey', c.table_name, c.column_name);
+    END LOOP;
+END$$;
