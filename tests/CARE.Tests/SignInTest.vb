@@ -28,7 +28,5 @@ Public Class SignInTest
         ' The expired licence hides every menu but Utilities, and there leaves Security.
         Assert.Contains(">Security</a>", dashboard)
         Assert.DoesNotContain("Provider Payment", dashboard)
-        ' This sign-in ended the shared session of the other screen tests.
-        Site.SignIn()
     End Sub
 End Class
