@@ -420,15 +420,21 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
     (376, 'SMSUtilityForm', 'SMSUtilityForm', 1, 'SMSUtilityForm');
 
 -- case-family: the security objects that the family case file names for its fields and tabs (FamilyController
--- SubFormSecurity; SSN, birth date and attendance code are saved only where their object grants it), and the option
+-- SubFormSecurity; SSN, birth date and attendance code are saved only where their object grants it; the income/fee
+-- record's fee type and schedule fields), and the option
 -- that picks where a family's children's programs are read (0: child programs).
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + row_number() OVER (), n, n, 1, n
 FROM unnest(ARRAY['PrimaryDOB', 'SecondaryDOB', 'PrimarySSN', 'SecondarySSN', 'PrimaryAttendanceCode', 'SecondaryAttendanceCode',
-                  'FamilyLaserficheDocumentForm', 'FamilyFeeForm']) n
+                  'FamilyLaserficheDocumentForm', 'FamilyFeeForm', 'frmFamilyIncomeFee_FamilyFeeType', 'frmFamilyIncomeFee_FamilyFeeSchedule']) n
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
 SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'ProgramSource', '0';
+
+-- reports-a: the security object that the agency voucher summary report names.
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
 
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
@@ -494,3 +500,10 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('TimeSheetPreventExcessOfMonthlyRMR', '0'), ('IgnoreEveningWeekend', '0'), ('PreVoucherReportFormat', '0'),
         ('VoucherReportFormat', '0'), ('ApplyProviderPaymentQueueFilter', 'False')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- The payment types that the schedule code names by code: 01 regular, 02 vacation.
+INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
+    SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);
+-- The relationship that the child's emergency contacts give the family's parents (code 01).
+INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
+    SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');

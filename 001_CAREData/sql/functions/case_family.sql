@@ -163,10 +163,11 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i.idate, i."InvoiceID"
 $$;
 
--- A family member's name: the secondary parent's for a member coded S (tlkpFamilyMember), else the primary's.
+-- A family member's name: the secondary parent's for a member coded B (tlkpFamilyMember: A primary, B secondary,
+-- C child), else the primary's.
 CREATE OR REPLACE FUNCTION "cf_ParentName"("criFamilyID" integer, "criFamilyMemberID" smallint) RETURNS text
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN m."FamilyMemberCode" ILIKE 'S%' THEN concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName")
+    SELECT CASE WHEN m."FamilyMemberCode" = 'B' THEN concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName")
                 ELSE concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName") END
     FROM "tblFamily" f LEFT JOIN "tlkpFamilyMember" m ON m."FamilyMemberID" = "criFamilyMemberID"
     WHERE f."FamilyID" = "criFamilyID"
@@ -303,5 +304,221 @@ CREATE OR REPLACE FUNCTION "GetSQLInformation"()
 RETURNS TABLE ("SQLVersion" text, "DataBaseName" text, "ServerName" text)
 LANGUAGE sql STABLE AS $$
     SELECT version(), current_database()::text, coalesce(host(inet_server_addr()), 'localhost') || ':' || current_setting('port')
+$$;
+
+-- Copies a notice of action (FamilyNOARepository.CopyNOA): a new notice under the next FamilyNOAID, dated today,
+-- entered by the user, not yet printed, with the original's children, schedules and required documents. Returns
+-- the new notice's ID, none when the original is missing.
+CREATE OR REPLACE FUNCTION "FamilyNOA_Copy"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS SETOF integer LANGUAGE plpgsql AS $$
+DECLARE
+    original "tlnkFamilyNOA";
+    newid integer;
+BEGIN
+    SELECT * INTO original FROM "tlnkFamilyNOA" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    IF NOT FOUND THEN RETURN; END IF;
+    newid := "spGetNextID"('FamilyNOAID');
+    INSERT INTO "tlnkFamilyNOA" SELECT (jsonb_populate_record(original, jsonb_build_object('FamilyNOAID', newid,
+        'NOADate', localtimestamp(0), 'Printed', false, 'EntryUserID', "criUserID", 'EntryDate', localtimestamp(0),
+        'UpdateUserID', NULL, 'UpdateDate', NULL))).*;
+    INSERT INTO "tlnkFamilyNOAChildProvider" ("FamilyNOAID", "ChildID", "ProviderID")
+        SELECT newid, "ChildID", "ProviderID" FROM "tlnkFamilyNOAChildProvider" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID")
+        SELECT newid, "ScheduleID" FROM "tlnkFamilyNOAChildSchedule" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOARequiredDocument" ("FamilyNOAID", "RequiredDocumentID")
+        SELECT newid, "RequiredDocumentID" FROM "tlnkFamilyNOARequiredDocument" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    RETURN NEXT newid;
+END
+$$;
+
+-- The required documents a notice asks for (criAssigned 1: those linked to it) or may still ask for (0: the active
+-- ones not linked); the view shows the English or Spanish name by criLanguage.
+CREATE OR REPLACE FUNCTION "FamilyRequestDocumentation_RequiredDocuments"("criFamilyRequestForDocumentationID" integer DEFAULT NULL,
+    "criLanguage" smallint DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpRequiredDocument" LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpRequiredDocument" d
+    WHERE CASE WHEN coalesce("criAssigned", 0) = 1
+               THEN EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID")
+               ELSE NOT d."Inactive" AND NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOARequiredDocument" l WHERE l."FamilyNOAID" = "criFamilyRequestForDocumentationID" AND l."RequiredDocumentID" = d."RequiredDocumentID") END
+$$;
+
+-- Payment plans. A plan's ledger rows (tblARLedger) carry the reference PP<plan ID>: a credit that closes each
+-- invoice the plan takes over, and one new invoice per payment. The transaction type is the one coded PP where the
+-- agency set it up (0 otherwise).
+CREATE OR REPLACE FUNCTION "sfrmFamily_subPaymentPlan_InvoiceBalance"("criPaymentPlanID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criCreationDate" timestamp DEFAULT NULL,
+    "criInvoiceIDList" text DEFAULT NULL, "criNumberOfPayments" integer DEFAULT NULL, "criTotalAmount" numeric DEFAULT NULL,
+    "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    ref text := 'PP' || "criPaymentPlanID";
+    ttype integer := coalesce((SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE t."TransactionTypeCode" = 'PP' LIMIT 1), 0);
+    payments integer := greatest(coalesce("criNumberOfPayments", 1), 1);
+    each numeric := round(coalesce("criTotalAmount", 0) / greatest(coalesce("criNumberOfPayments", 1), 1), 2);
+    i integer;
+BEGIN
+    INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ProgramID", "Total",
+                               "TransactionTypeID", "ReferenceNo", "Description", "UserID", "Void")
+    SELECT coalesce("criCreationDate", localtimestamp(0)), "criPaymentPlanID", l."InvoiceID", min(l."InvoiceDate"), "criFamilyID",
+           max(l."ProgramID"), -sum(l."Total"), ttype, ref, 'Moved to payment plan ' || "criPaymentPlanID", "criUserID", false
+    FROM "tblARLedger" l
+    WHERE l."FamilyID" = "criFamilyID" AND NOT l."Void"
+      AND l."InvoiceID"::text = ANY (string_to_array(replace(coalesce("criInvoiceIDList", ''), ' ', ''), ','))
+    GROUP BY l."InvoiceID" HAVING sum(l."Total") <> 0;
+    FOR i IN 1..payments LOOP
+        INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "Total", "TransactionTypeID",
+                                   "ReferenceNo", "Description", "UserID", "Void")
+        VALUES (coalesce("criCreationDate", localtimestamp(0)), "criPaymentPlanID", "spGetNextID"('InvoiceID'),
+                coalesce("criStartDate", localtimestamp(0)) + (i - 1) * interval '1 month', "criFamilyID",
+                CASE WHEN i = payments THEN coalesce("criTotalAmount", 0) - each * (payments - 1) ELSE each END,
+                ttype, ref, format('Payment plan %s: payment %s of %s', "criPaymentPlanID", i, payments), "criUserID", false);
+    END LOOP;
+    RETURN payments;
+END
+$$;
+
+-- Posts a queued payment plan (FamilyPaymentPlanQueueRepository.post): the plan is made from the queue row, its
+-- invoices are moved into it, and the row leaves the queue.
+CREATE OR REPLACE FUNCTION "sinsFamilyPaymentPlan"("criPaymentPlanQueueID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    q "tblFamilyPaymentPlanQueue";
+    planid integer;
+BEGIN
+    SELECT * INTO q FROM "tblFamilyPaymentPlanQueue" WHERE "PaymentPlanQueueID" = "criPaymentPlanQueueID" AND NOT "Void";
+    IF NOT FOUND THEN RETURN 0; END IF;
+    INSERT INTO "tblFamilyPaymentPlan" ("FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount", "NumberOfPayments", "Void")
+    VALUES (q."FamilyID", coalesce(q."CreationDate", localtimestamp(0)), q."EffectiveDate", q."Description", q."TotalAmount", q."NumberOfPayments", false)
+    RETURNING "PaymentPlanID" INTO planid;
+    PERFORM "sfrmFamily_subPaymentPlan_InvoiceBalance"(planid, q."FamilyID", q."EffectiveDate", q."CreationDate", q."InvoiceIDs",
+                                                        q."NumberOfPayments", q."TotalAmount", "criUserID");
+    DELETE FROM "tblFamilyPaymentPlanQueue" WHERE "PaymentPlanQueueID" = q."PaymentPlanQueueID";
+    RETURN planid;
+END
+$$;
+
+-- Activity on a queued plan's invoices since it was queued (ledger rows entered after its entry date): the queue
+-- screen warns before posting over it.
+CREATE OR REPLACE FUNCTION "sfrmFamilyPaymentPlanQueue_FutureActivity"("criFamilyPaymentPlanQueueID" integer DEFAULT NULL)
+RETURNS TABLE ("FutureActivity" integer) LANGUAGE sql STABLE AS $$
+    SELECT count(l.*)::integer FROM "tblFamilyPaymentPlanQueue" q
+    JOIN "tblARLedger" l ON l."FamilyID" = q."FamilyID" AND NOT l."Void"
+        AND l."InvoiceID"::text = ANY (string_to_array(replace(coalesce(q."InvoiceIDs", ''), ' ', ''), ','))
+        AND l."LedgerDate" > coalesce(q."EntryDate", q."CreationDate", '-infinity')
+    WHERE q."PaymentPlanQueueID" = "criFamilyPaymentPlanQueueID"
+$$;
+
+-- A family's payment plans with the invoices each made and what is left to pay on them.
+CREATE OR REPLACE FUNCTION "Family_lstPaymentPlan"("criFamilyID" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "CreationDate" timestamp, "EffectiveDate" timestamp, "Description" text,
+    "TotalAmount" numeric, "InvoiceIDs" text, "ID" integer, "NumberOfPayments" integer, "Balance" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT p."FamilyID", p."CreationDate", p."EffectiveDate", p."Description", p."TotalAmount",
+           (SELECT string_agg(DISTINCT l."InvoiceID"::text, ',') FROM "tblARLedger" l
+            WHERE l."ReferenceNo" = 'PP' || p."PaymentPlanID" AND l."FamilyID" = p."FamilyID" AND l."Total" > 0),
+           p."PaymentPlanID", p."NumberOfPayments",
+           coalesce((SELECT sum(l."Total") FROM "tblARLedger" l WHERE l."FamilyID" = p."FamilyID" AND NOT l."Void"
+                     AND l."InvoiceID" IN (SELECT x."InvoiceID" FROM "tblARLedger" x
+                                           WHERE x."ReferenceNo" = 'PP' || p."PaymentPlanID" AND x."Total" > 0)), 0)
+    FROM "tblFamilyPaymentPlan" p
+    WHERE p."FamilyID" = "criFamilyID" AND NOT p."Void"
+$$;
+
+-- The ledger rows of a plan's invoices: its payments due and what was paid on them.
+CREATE OR REPLACE FUNCTION "FamilyPaymentPlan_lstDetail"("criPaymentPlanID" integer DEFAULT NULL)
+RETURNS TABLE ("InvoiceID" integer, "TransactionTypeID" integer, "TransactionType" text, "PaymentMethodID" integer,
+    "PaymentMethod" text, "DueDate" text, "TransactionDate" text, "Amount" numeric, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."InvoiceID", l."TransactionTypeID", t."TransactionType", l."PaymentMethodID", m."PaymentMethod",
+           to_char(l."InvoiceDate", 'MM/DD/YYYY'), to_char(l."LedgerDate", 'MM/DD/YYYY'), l."Total", pr."ProgramName"
+    FROM "tblARLedger" l
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = l."PaymentMethodID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
+    WHERE NOT l."Void" AND l."InvoiceID" IN (SELECT x."InvoiceID" FROM "tblARLedger" x
+                                            WHERE x."ReferenceNo" = 'PP' || "criPaymentPlanID" AND x."Total" > 0)
+    ORDER BY l."InvoiceDate", l."InvoiceID", l."LedgerID"
+$$;
+
+-- Paid attendance (tblAttendanceHistory) of the family's children after a termination date: the case information
+-- screen refuses a termination date that payments already follow. Listed with the unreached procedures; every case
+-- information save runs it.
+CREATE OR REPLACE FUNCTION "sfrmFamily_ValidateTermDateCascade"("criFamilyID" integer DEFAULT NULL, "criTermDate" timestamp DEFAULT NULL)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT count(*)::integer FROM "tblAttendanceHistory" a JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    WHERE c."FamilyID" = "criFamilyID" AND "criTermDate" IS NOT NULL AND a."AttendanceDate" > "criTermDate"
+$$;
+
+-- The contacts of a family's service needs (FamilyServiceNeedController), each with its communication type and the
+-- name of the need it belongs to.
+CREATE OR REPLACE FUNCTION "FamilyServiceNeed_lstContacts"("criFamilyID" integer DEFAULT NULL)
+RETURNS TABLE ("ID" integer, "ContactName" text, "PhoneNumber" text, "Extension" text, "CommType" text, "Description" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."FamilyServiceNeedContactsID", c."ContactName", c."PhoneNumber", c."Extension", t."CommType", n."Name"
+    FROM "tlnkFamilyServiceNeedContacts" c
+    JOIN "tblFamilyServiceNeed" n ON n."FamilyServiceNeedID" = c."FamilyServiceNeedID"
+    LEFT JOIN "tlkpCommunicationType" t ON t."CommTypeID" = c."CommTypeID"
+    WHERE n."FamilyID" = "criFamilyID"
+    ORDER BY n."FamilyServiceNeedID", c."FamilyServiceNeedContactsID"
+$$;
+
+-- The CARE export of families (Home/UpdateExportCARERecords): one line a record in the layout that the CARE import
+-- (UpdateImportCARERecords) reads back, comma separated, empty for a missing value: HF1 the family (codes for relationship, ethnicity,
+-- language, county and termination reason), HF2 its eligibilities, HF3 its need statuses. The caller writes every
+-- row of every result set, its columns joined by commas; here each row is a whole line, families first, each
+-- family's records together. Families of the division (0: all) served in the period, with a child scheduled in a
+-- program of the program group when one is given.
+CREATE OR REPLACE FUNCTION "spExportCARE_Family"("criDivisionID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Line" text) LANGUAGE sql STABLE AS $$
+    WITH fam AS (
+        SELECT f.*, coalesce(nullif(f."FamilyUniqueID", ''), f."FamilyID"::text) AS uid
+        FROM "tblFamily" f
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND ("criStopDate" IS NULL OR f."FirstServedDate" IS NULL OR f."FirstServedDate" <= "criStopDate")
+          AND ("criStartDate" IS NULL OR f."TermDate" IS NULL OR f."TermDate" >= "criStartDate")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (
+                SELECT 1 FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+                JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+                JOIN "tlnkProgramGroupProgram" g ON g."ProgramID" = d."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"
+                WHERE c."FamilyID" = f."FamilyID"))
+    ),
+    lines AS (
+        SELECT f."FamilyID", 1 AS kind, 0 AS seq, concat_ws(',', 'HF1', f.uid, coalesce(to_char(f."FirstServedDate", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."CertStartDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."CertStopDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."TermDate", 'MM/DD/YYYY'), ''),
+               coalesce(r1."RelationshipCode", ''), coalesce(f."PrimaryFirstName", ''), coalesce(f."PrimaryLastName", ''),
+               coalesce(f."PrimarySSN", ''), coalesce(to_char(f."PrimaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."PrimaryGenderID"::text, ''),
+               coalesce(e1."EthnicityCode", ''), coalesce(l1."NativeLanguageCode", ''), coalesce(f."PrimaryHomePhone", ''),
+               coalesce(r2."RelationshipCode", ''), coalesce(f."SecondaryFirstName", ''), coalesce(f."SecondaryLastName", ''),
+               coalesce(f."SecondarySSN", ''), coalesce(to_char(f."SecondaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."SecondaryGenderID"::text, ''),
+               coalesce(e2."EthnicityCode", ''), coalesce(l2."NativeLanguageCode", ''), coalesce(f."SecondaryHomePhone", ''),
+               coalesce(f."Address1", ''), coalesce(f."Address2", ''), coalesce(f."City", ''), coalesce(f."State", ''),
+               coalesce(f."ZipCode", ''), coalesce(f."MailAddress1", ''), coalesce(f."MailAddress2", ''), coalesce(f."MailCity", ''),
+               coalesce(f."MailState", ''), coalesce(f."MailZipCode", ''), coalesce(f."PrimaryEmailAddress", ''),
+               coalesce(f."SecondaryEmailAddress", ''), coalesce(cn."FIPSCountyCode", ''), f."WaiveFee"::text, f."Spanish"::text, f."SingleParent"::text,
+               coalesce(f."CaseNumber", ''), coalesce(f."FoodProgramCaseNumber", ''), coalesce(f."CalWORKsID", ''),
+               coalesce(f."FDPIRID", ''), coalesce(f."KINGAPID", ''), coalesce(to_char(f."PaymentPlanDate", 'MM/DD/YYYY'), ''), f."SSNConsent"::text,
+               coalesce(to_char(f."CashAidTermDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."IneligibilityDate", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."Stage1Date", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage2Date", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage3Date", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."DiversionDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage1Stop", 'MM/DD/YYYY'), ''), coalesce(to_char(f."Stage2Stop", 'MM/DD/YYYY'), ''),
+               coalesce(to_char(f."Stage3Stop", 'MM/DD/YYYY'), ''), f."OnAid"::text, f."NoLongerOnAid"::text, f."TwoParent"::text, coalesce(t."TerminationReasonCode", ''))
+        FROM fam f
+        LEFT JOIN "tlkpRelationship" r1 ON r1."RelationshipID" = f."PrimaryRelationshipID"
+        LEFT JOIN "tlkpRelationship" r2 ON r2."RelationshipID" = f."SecondaryRelationshipID"
+        LEFT JOIN "tlkpEthnicity" e1 ON e1."EthnicityID" = f."PrimaryEthnicityID"
+        LEFT JOIN "tlkpEthnicity" e2 ON e2."EthnicityID" = f."SecondaryEthnicityID"
+        LEFT JOIN "tlkpNativeLanguage" l1 ON l1."NativeLanguageID" = f."PrimaryNativeLanguageID"
+        LEFT JOIN "tlkpNativeLanguage" l2 ON l2."NativeLanguageID" = f."SecondaryNativeLanguageID"
+        LEFT JOIN "tsysFIPSCounty" cn ON cn."FIPSCountyID" = f."FIPSCountyID"
+        LEFT JOIN "tlkpTerminationReason" t ON t."TerminationReasonID" = f."TerminationReasonID"
+        UNION ALL
+        SELECT f."FamilyID", 2, e."FamilyEligibilityID", concat_ws(',', 'HF2', f.uid, e."EligibilityID")
+        FROM fam f JOIN "tlnkFamilyEligibility" e ON e."FamilyID" = f."FamilyID"
+        UNION ALL
+        SELECT f."FamilyID", 3, n."FamilyNeedStatusID", concat_ws(',', 'HF3', f.uid, coalesce(s."NeedStatusCode", ''), coalesce(n."FamilyMemberID"::text, ''),
+               coalesce(to_char(n."StartDate", 'MM/DD/YYYY'), ''), coalesce(to_char(n."StopDate", 'MM/DD/YYYY'), ''))
+        FROM fam f JOIN "tlnkFamilyNeedStatus" n ON n."FamilyID" = f."FamilyID" JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = n."NeedStatusID"
+    )
+    SELECT x.line FROM (SELECT l."FamilyID", l.kind, l.seq, l.concat_ws AS line FROM lines l) x ORDER BY x."FamilyID", x.kind, x.seq
 $$;
 RESET check_function_bodies;
