@@ -484,13 +484,6 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('ProviderDisableNotificationOfCopyMainAddress', '0'), ('AllowAPIDDuplicate', '0'),
         ('AllowDupProviderEmail', '0'), ('ProgramSource', '2')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
--- The payment types that the schedule code names by code: 01 regular, 02 vacation.
-INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
-    SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);
--- The relationship that the child's emergency contacts give the family's parents (code 01).
-INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
-    SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
 -- System options that the provider payment screens, the voucher export and check printing read without a default
 -- (formats: the standard ones; switches off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
@@ -500,3 +493,10 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('TimeSheetPreventExcessOfMonthlyRMR', '0'), ('IgnoreEveningWeekend', '0'), ('PreVoucherReportFormat', '0'),
         ('VoucherReportFormat', '0'), ('ApplyProviderPaymentQueueFilter', 'False')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- The payment types that the schedule code names by code: 01 regular, 02 vacation.
+INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
+    SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);
+-- The relationship that the child's emergency contacts give the family's parents (code 01).
+INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
+    SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
