@@ -41,9 +41,15 @@ DECLARE
 BEGIN
     -- A key that its table numbers itself (an identity column) comes from that column's sequence, past any row
     -- already there, so that the keys taken here and those the database gives never meet.
+    -- (Not where another table keys its rows by a plain column of that name, as tlnkChildStatus beside the
+    -- identity of tlkpChildStatus: the counter below serves those.)
     SELECT c.table_name, c.column_name INTO col FROM information_schema.columns c
     WHERE c.table_schema = current_schema() AND c.column_name = $1 AND c.is_identity = 'YES' LIMIT 1;
-    IF FOUND THEN
+    IF FOUND AND NOT EXISTS (
+        SELECT 1 FROM information_schema.key_column_usage k
+        JOIN information_schema.table_constraints t ON t.constraint_name = k.constraint_name AND t.table_schema = k.table_schema
+        JOIN information_schema.columns c ON c.table_schema = k.table_schema AND c.table_name = k.table_name AND c.column_name = k.column_name
+        WHERE k.table_schema = current_schema() AND k.column_name = $1 AND t.constraint_type = 'PRIMARY KEY' AND c.is_identity = 'NO') THEN
         EXECUTE format('SELECT greatest(nextval(pg_get_serial_sequence(%L, %L)), coalesce(max(%I), 0) + 1) FROM %I',
                        quote_ident(col.table_name), col.column_name, col.column_name, col.table_name) INTO "ID";
         PERFORM setval(pg_get_serial_sequence(quote_ident(col.table_name), col.column_name), "ID");
