@@ -193,4 +193,15 @@ Public Class ReportsCTests
         Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
         Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
     End Sub
+    <Fact>
+    Public Sub J153_FeeProjectionProcessAndReport()
+        Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}
+        Assert.Contains("<form", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
+        Site.Post("/Reports/FamilyFeeProjectionReport/ProcessProjection", criteria)
+        ' January to June 2026 at 12.34 a weekday (22, 20, 22, 22, 21 and 22 days); February and March were billed
+        ' (300 and 75.50), so the revised projection is those plus January, April, May and June projected.
+        AssertPdf(Report("/Reports/FamilyFeeProjectionReport/DisplayReport", criteria), "Program " & T, "Fam" & T & ", Pat", "$271.48", "$246.80",
+                  "$1,591.86", "$375.50", "$1,449.08")
+        Assert.Contains("""success"":0", Site.GetPage("/Reports/FamilyFeeProjectionReport/ProjectionProcessCancel"))
+    End Sub
 End Class

@@ -656,3 +656,118 @@ BEGIN
     END IF;
     RETURN QUERY SELECT "criAgencyName";
 END $$;
+
+-- Family fee projection for the fiscal year of StartDate (July to June), by family, child and program: each month's
+-- fees billed (Actual: posted fee lines, and adjustments with IncludeAdjustment), projected (Proj: the projection
+-- results that spCalc option 5 wrote from the schedules) and queued for billing (Pending: the fee queue). The revised
+-- annual projection takes the billed fee where a month was billed, else the projection. WaivedFee keeps the
+-- families that waive their fees; ProgramID is a comma list of programs, or none for all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeProjection"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProgramID" text DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criWaivedFee" boolean DEFAULT false, "criIncludeAdjustment" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text, "ProgramID" integer, "ProgramName" text,
+               "JulActual" numeric, "AugActual" numeric, "SepActual" numeric, "OctActual" numeric, "NovActual" numeric, "DecActual" numeric, "JanActual" numeric, "FebActual" numeric, "MarActual" numeric, "AprActual" numeric, "MayActual" numeric, "JunActual" numeric, "TotalActual" numeric,
+               "JulProj" numeric, "AugProj" numeric, "SepProj" numeric, "OctProj" numeric, "NovProj" numeric, "DecProj" numeric, "JanProj" numeric, "FebProj" numeric, "MarProj" numeric, "AprProj" numeric, "MayProj" numeric, "JunProj" numeric, "TotalProj" numeric,
+               "JulPending" numeric, "AugPending" numeric, "SepPending" numeric, "OctPending" numeric, "NovPending" numeric, "DecPending" numeric, "JanPending" numeric, "FebPending" numeric, "MarPending" numeric, "AprPending" numeric, "MayPending" numeric, "JunPending" numeric,
+               "JulErr" text, "AugErr" text, "SepErr" text, "OctErr" text, "NovErr" text, "DecErr" text, "JanErr" text, "FebErr" text, "MarErr" text, "AprErr" text, "MayErr" text, "JunErr" text,
+               "RevisedAnnualProjection" numeric, "WaivedFees" numeric, "OverallProgramCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date((extract(year FROM "criStartDate") - CASE WHEN extract(month FROM "criStartDate") < 7 THEN 1 ELSE 0 END)::int, 7, 1) s),
+    x AS (
+        SELECT l."FamilyID", l."ChildID", l."ProgramID", extract(month FROM l."StartDate")::int m, 1 kind, l."Total" amt, 0::numeric waived
+        FROM "tblARLedger" l, fy
+        WHERE NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL AND l."StartDate" >= fy.s AND l."StartDate" < fy.s + interval '1 year'
+          AND (l."TransactionTypeID" IS DISTINCT FROM "FamilyFee_TransactionType"('A') OR coalesce("criIncludeAdjustment", false))
+        UNION ALL
+        SELECT r."FamilyID", r."ChildID", r."ProgramID", extract(month FROM r."StartDate")::int, 2, r."Total", coalesce(r."WaivedTotal", 0)
+        FROM "tblFamilyFeeProjectionResult" r, fy WHERE r."StartDate" >= fy.s AND r."StartDate" < fy.s + interval '1 year'
+        UNION ALL
+        SELECT q."FamilyID", q."ChildID", q."ProgramID", extract(month FROM q."StartDate")::int, 3, q."Total", 0
+        FROM "tblFamilyFeeQueue" q, fy WHERE q."StartDate" >= fy.s AND q."StartDate" < fy.s + interval '1 year'),
+    billed AS (SELECT DISTINCT x."ChildID", x."ProgramID", x.m FROM x WHERE x.kind = 1)
+    SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProgramID", p."ProgramName",
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 6), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 6), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 6), 0),
+           NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text,
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 OR (x.kind = 2 AND b.m IS NULL)), 0),
+           coalesce(sum(x.waived), 0), count(*) OVER (PARTITION BY p."ProgramID")
+    FROM x
+    LEFT JOIN billed b ON x.kind = 2 AND b."ChildID" = x."ChildID" AND b."ProgramID" = x."ProgramID" AND b.m = x.m
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND (coalesce("criProgramID", '') IN ('', '0') OR p."ProgramID"::text = ANY (string_to_array(replace("criProgramID", ' ', ''), ',')))
+      AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criWaivedFee", false) OR NOT coalesce(f."WaiveFee", false))
+    GROUP BY f."FamilyID", c."ChildID", p."ProgramID"
+    ORDER BY p."ProgramName", 2, 4
+$$;
+
+-- The projection's progress: spCalc writes the projection in one run, so the records written are the records done.
+CREATE OR REPLACE FUNCTION "FamilyFeeProjection_CheckStatus"()
+RETURNS TABLE ("TotalRecordCount" integer, "CurrentRecord" integer, "StartDate" timestamp, "StopDate" timestamp, "CurrentDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::int, count(*)::int, min(r."StartDate"), max(r."StopDate"), now()::timestamp FROM "tblFamilyFeeProjectionResult" r
+$$;
+
+-- Cancelling a projection: spCalc runs to its end within the request that started it, so none is left running; the
+-- rows cancelled (none).
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeProjectionCancel"("criCancelled" integer DEFAULT 1)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT 0
+$$;
+
+-- spCalc as the family fee projection calls it (option 5), with its WaivedFee criterion: the same calculation
+-- (payment.sql's spCalc hands option 5 to the family fee projection); a family that waives its fee is given no fee
+-- there, so WaivedFee changes nothing that is written.
+CREATE OR REPLACE FUNCTION "spCalc"("criWaivedFee" boolean, "criOption" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criProgramID" => "criProgramID",
+                    "criProviderID" => "criProviderID", "criStartDate" => "criStartDate", "criStopDate" => "criStopDate", "criUserID" => "criUserID",
+                    "criDivisionID" => "criDivisionID", "criSpecialistID" => "criSpecialistID", "criProgramGroupID" => "criProgramGroupID")
+$$;
