@@ -1,0 +1,1069 @@
+-- CARE report procedures as PostgreSQL functions (report jobs J181–J212: initial sheet, LIC-9040, monthly
+-- attendance billing, outstanding invoices, payment export log / GEARS / summary / validation, personal rights,
+-- provider count, enrollment count, listing by program, log notes, non-operational days, direct deposit).
+-- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one; IDs are
+-- double precision, since some controllers send doubles. AgencyOwnedCenter 1 agency-owned centers, 0 the others,
+-- anything else all.
+
+-- Each child's schedules that overlap [s, e], with the child, family, provider and classroom.
+CREATE OR REPLACE FUNCTION "rptdSchedules"(s timestamp, e timestamp, div double precision, prov double precision,
+    cls double precision, aoc double precision DEFAULT 2, kid double precision DEFAULT 0, fam double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ClassroomID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ChildName" text, "ParentName" text, "ProviderName" text, "ClassName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT sc."ScheduleID", sc."ChildID", c."FamilyID", sc."ProviderID", sc."ClassroomID", sc."StartDate", sc."StopDate",
+           c."LastName" || ', ' || c."FirstName", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", p."ProviderName", cl."ClassName"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = sc."ClassroomID"
+    WHERE (s IS NULL OR coalesce(sc."StopDate", s) >= s) AND (e IS NULL OR sc."StartDate" <= e)
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(prov, 0) = 0 OR sc."ProviderID" = prov)
+      AND (coalesce(cls, 0) = 0 OR sc."ClassroomID" = cls)
+      AND (coalesce(kid, 0) = 0 OR sc."ChildID" = kid)
+      AND (coalesce(fam, 0) = 0 OR c."FamilyID" = fam)
+      AND (coalesce(aoc, 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = (aoc = 1))
+$$;
+
+-- Initial sheet: each classroom's children for each business week (Monday to Friday) of the dates.
+CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortChild" double precision DEFAULT 0)
+RETURNS TABLE ("Semester" text, "SemesterYear" integer, "ChildName" text, "ParentName" text, "ClassName" text,
+               "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp, "ProviderName" text, "ClassroomID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN extract(month FROM w) <= 6 THEN 'Spring' ELSE 'Fall' END, extract(year FROM w)::int, x."ChildName", x."ParentName",
+           x."ClassName", w, w + interval '4 days', x."ProviderName", x."ClassroomID"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criAgencyOwnedCenter") x
+    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
+    WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
+    ORDER BY x."ProviderName", x."ClassName", w, CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
+$$;
+
+-- LIC-9040 facility roster: the children enrolled in the dates, with their physician and parents.
+CREATE OR REPLACE FUNCTION "srptLIC9040Report"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("TermDate" timestamp, "FirstEnrolled" timestamp, "PhysicianName" text, "PhysicianPhoneNumber" text, "ProviderID" integer,
+               "License" text, "ProviderName" text, "Date" timestamp, "LastName" text, "FirstName" text, "BirthDate" timestamp,
+               "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "PrimaryLastName" text,
+               "PrimaryFirstName" text, "SecondaryFirstName" text, "SecondaryLastName" text, "PrimaryHomePhone" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT c."TermDate", c."FirstEnrolled", c."PhysicianName", c."PhysicianPhoneNumber", p."ProviderID",
+           coalesce(p."LicenseNoPreSchool", p."LicenseNoInfant", p."LicenseNoSchool", p."LicenseNoFCC"), p."ProviderName", "criStopDate",
+           c."LastName", c."FirstName", c."BirthDate", f."Address1", f."Address2", f."City", f."State", f."ZipCode", f."PrimaryLastName",
+           f."PrimaryFirstName", f."SecondaryFirstName", f."SecondaryLastName", f."PrimaryHomePhone"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", 0, "criAgencyOwnedCenter") x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY p."ProviderName", c."LastName", c."FirstName"
+$$;
+
+-- Personal rights forms: one a child scheduled in the dates, with its provider's address.
+CREATE OR REPLACE FUNCTION "srptPersonalRights"("criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ProviderAddress" text, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderName", concat_ws(', ', p."Address1", p."City", p."State" || ' ' || p."ZipCode"),
+           c."FirstName" || ' ' || c."LastName"
+    FROM "rptdSchedules"("criScheduleDateFrom", "criScheduleDateTo", "criDivisionID", "criProviderID", 0, "criAgencyOwnedCenter",
+                         "criChildID", "criFamilyID") x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1, 3
+$$;
+
+-- Monthly attendance billing: each attendance of the dates (time in and out of its details), with the child's
+-- days and hours in the month.
+CREATE OR REPLACE FUNCTION "srptMonthlyAttendanceBilling"("criDivisionID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("CalendarDay" integer, "TimeIn" text, "TimeOut" text, "TotalDailyHours" numeric, "ChildID" integer, "Classroom" text,
+               "MonthOf" text, "ChildName" text, "TotalDays" bigint, "TotalMonthlyHours" numeric, "ClassroomID" integer,
+               "YearPart" integer, "MonthPart" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT extract(day FROM a."AttendanceDate")::int,
+           (SELECT to_char(min(d."TimeIn"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
+           (SELECT to_char(max(d."TimeOut"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
+           a."TotalHours", a."ChildID", cl."ClassName", trim(to_char(a."AttendanceDate", 'Month')) || ' ' || extract(year FROM a."AttendanceDate"),
+           c."LastName" || ', ' || c."FirstName",
+           count(*) OVER m, sum(a."TotalHours") OVER m, a."ClassroomID",
+           extract(year FROM a."AttendanceDate")::int, extract(month FROM a."AttendanceDate")::int
+    FROM "tblAttendance" a
+    JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = a."ClassroomID"
+    WHERE a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID")
+      AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR a."ClassroomID" = "criClassroomID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
+    WINDOW m AS (PARTITION BY a."ChildID", a."ClassroomID", date_trunc('month', a."AttendanceDate"))
+    ORDER BY c."LastName", c."FirstName", a."AttendanceDate"
+$$;
+
+-- Outstanding invoices: each month of the dates in which a child was scheduled with a provider and no payment
+-- (tblAPLedger, not void) covers it; the amount outstanding is the month's full-time rates of the schedule.
+CREATE OR REPLACE FUNCTION "srptOutstandingInvoices"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ProviderID" integer, "ProviderName" text, "ServiceMonth" text, "Total" numeric,
+               "ProviderEmail" text, "ProviderPhone" text, "FamilyID" integer, "PrimaryLastName" text, "PrimaryFirstName" text,
+               "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ScheduleID", x."ChildID", x."ProviderID", x."ProviderName", to_char(m, 'MM/YYYY'),
+           (SELECT coalesce(sum(sd."FullTimeRate"), 0) FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID"), p."Email", p."Phone",
+           x."FamilyID", f."PrimaryLastName", f."PrimaryFirstName", c."FirstName", c."LastName"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", 0) x
+    CROSS JOIN generate_series(date_trunc('month', "criStartDate"), "criStopDate", interval '1 month') m
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    WHERE x."StartDate" < m + interval '1 month' AND coalesce(x."StopDate", m) >= m
+      AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" AND sd."ProgramID" = "criProgramID"))
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ScheduleID" = x."ScheduleID" AND NOT l."Void"
+                      AND l."StartDate" < m + interval '1 month' AND l."StopDate" >= m)
+    ORDER BY x."ProviderName", m, c."LastName"
+$$;
+
+-- The provider payments (current ledger, or the archive for DataSource 2).
+CREATE OR REPLACE FUNCTION "rptdLedger"(src double precision DEFAULT 1)
+RETURNS SETOF "tblAPLedger" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "tblAPLedger" WHERE coalesce(src, 1) <> 2
+    UNION ALL
+    SELECT *
+    FROM "tarcAPLedger" WHERE src = 2
+$$;
+
+-- Payment export log: the payments exported in the dates, a row a voucher and child.
+CREATE OR REPLACE FUNCTION "srptPaymentExportLog"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1)
+RETURNS TABLE ("VoucherID" integer, "BatchID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+               "Total" numeric, "ExportDate" timestamp, "StartDate" timestamp, "StopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT l."VoucherID", l."BatchID", l."ChildID", c."LastName" || ', ' || c."FirstName", l."ProviderID", p."ProviderName",
+           sum(l."Total"), l."ExportDate", min(l."StartDate"), max(l."StopDate")
+    FROM "rptdLedger"("criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE l."Exported" AND NOT l."Void" AND l."ExportDate"::date BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+    GROUP BY l."VoucherID", l."BatchID", l."ChildID", c."LastName", c."FirstName", l."ProviderID", p."ProviderName", l."ExportDate"
+    ORDER BY l."ExportDate", l."VoucherID"
+$$;
+
+-- Payments into GEARS: each child's payments of the ledger dates and batches, with the family's case number, the
+-- child's GEARS client ID, the schedule's start (authorization) and the provider's GAIN number.
+CREATE OR REPLACE FUNCTION "srptPaymentsIntoGEARS"("criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0)
+RETURNS TABLE ("CaseNumber" text, "CID" text, "AuthorizationDate" timestamp, "PaymentDate" timestamp, "AmountPerChild" numeric,
+               "GAINNumber" text, "ChildID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "BatchNumber" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT f."CaseNumber", c."GEARSClientID", min(sc."StartDate"), coalesce(l."IssueDate", l."LedgerDate"), sum(l."Total"),
+           (SELECT g."GAINNumber" FROM "tblProviderGAIN" g WHERE g."ProviderID" = l."ProviderID" ORDER BY g."ProviderGAINID" LIMIT 1),
+           l."ChildID", l."ProviderID", min(l."StartDate"), max(l."StopDate"), l."BatchID"
+    FROM "tblAPLedger" l
+    JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = l."ScheduleID"
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce("criLedgerStartDate", '-infinity') AND coalesce("criLedgerStopDate", 'infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criBatchIDStart", 0) = 0 OR l."BatchID" >= "criBatchIDStart")
+      AND (coalesce("criBatchIDStop", 0) = 0 OR l."BatchID" <= "criBatchIDStop")
+    GROUP BY f."CaseNumber", c."GEARSClientID", coalesce(l."IssueDate", l."LedgerDate"), l."ChildID", l."ProviderID", l."BatchID"
+    ORDER BY f."CaseNumber", l."ChildID"
+$$;
+
+-- Payment summary: a row a family and month of the ledger dates: the children paid for and the total, the
+-- family's fees of the month, and of them the infants (under 2 at the service start) and school-age children
+-- (6 and over) with their totals.
+CREATE OR REPLACE FUNCTION "srptPaymentSummary"("criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1, "criProgramID" double precision DEFAULT 0)
+RETURNS TABLE ("ParentName" text, "SSN" text, "ChildCount" bigint, "Total" numeric, "MonthName" text, "FamilyFee" numeric,
+               "ProgramID" integer, "ProgramName" text, "LedgerStartDate" timestamp, "LedgerStopDate" timestamp,
+               "DistinctFamilyCount" bigint, "Infant" bigint, "InfantTotal" numeric, "SchoolAge" bigint, "SchoolTotal" numeric,
+               "DistinctInfantCount" bigint, "DistinctSchoolAgeCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, age(l."StartDate", c."BirthDate") < interval '2 years' infant, age(l."StartDate", c."BirthDate") >= interval '6 years' school,
+               date_trunc('month', l."StartDate") m
+        FROM "rptdLedger"("criDataSource") l
+        JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce("criLedgerStartDate", '-infinity') AND coalesce("criLedgerStopDate", 'infinity')
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID"))
+    SELECT f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."PrimarySSN", count(DISTINCT l."ChildID"), sum(l."Total"),
+           trim(to_char(l.m, 'Month')) || ' ' || extract(year FROM l.m),
+           (SELECT coalesce(sum(a."Total"), 0) FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
+            WHERE a."FamilyID" = l."FamilyID" AND a."ProgramID" = l."ProgramID" AND t."TransactionTypeCode" = 'F' AND NOT a."Void"
+              AND date_trunc('month', a."StartDate") = l.m),
+           l."ProgramID", pr."ProgramName", "criLedgerStartDate", "criLedgerStopDate",
+           (SELECT count(DISTINCT y."FamilyID") FROM l y WHERE y."ProgramID" = l."ProgramID"),
+           count(DISTINCT l."ChildID") FILTER (WHERE l.infant), coalesce(sum(l."Total") FILTER (WHERE l.infant), 0),
+           count(DISTINCT l."ChildID") FILTER (WHERE l.school), coalesce(sum(l."Total") FILTER (WHERE l.school), 0),
+           (SELECT count(DISTINCT y."ChildID") FROM l y WHERE y."ProgramID" = l."ProgramID" AND y.infant),
+           (SELECT count(DISTINCT y."ChildID") FROM l y WHERE y."ProgramID" = l."ProgramID" AND y.school)
+    FROM l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
+    GROUP BY f."PrimaryLastName", f."PrimaryFirstName", f."PrimarySSN", l."FamilyID", l.m, l."ProgramID", pr."ProgramName"
+    ORDER BY pr."ProgramName", l.m, 1
+$$;
+
+-- Payment validation: each voucher's payment for a child set against what its rate and units calculate to
+-- (Rate × Units of its lines), where the change is at least the excess percentage.
+CREATE OR REPLACE FUNCTION "srptPaymentCalculation"("criDivisionID" double precision DEFAULT 0, "criBatchIDStart" double precision DEFAULT 0,
+    "criBatchIDStop" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criVoucherStartDate" timestamp DEFAULT NULL, "criVoucherStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criExcessPercentage" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "PaymentAmount" numeric, "VoucherID" integer, "VoucherDate" timestamp, "CalculatedAmount" numeric,
+               "PercentChange" numeric, "StartDate" timestamp, "StopDate" timestamp, "UserName" text, "ProviderID" integer,
+               "FamilyID" integer, "Payee" text, "ProviderName" text, "ProviderAPID" text, "LastName" text, "FirstName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (
+        SELECT l."ChildID", sum(l."Total") pay, l."VoucherID", l."LedgerDate", sum(round(l."Rate" * l."Units", 2)) calc,
+               round(100 * (sum(l."Total") - sum(round(l."Rate" * l."Units", 2))) / nullif(sum(round(l."Rate" * l."Units", 2)), 0), 2) pct,
+               min(l."StartDate"), max(l."StopDate"), u."FirstName" || ' ' || u."LastName", l."ProviderID", l."FamilyID", p."PayeeName",
+               p."ProviderName", p."ProviderAPID", c."LastName", c."FirstName"
+        FROM "tblAPLedger" l
+        JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+        LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+        LEFT JOIN "tlkpUser" u ON u."UserID" = l."UserID"
+        WHERE NOT l."Void"
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criBatchIDStart", 0) = 0 OR l."BatchID" >= "criBatchIDStart")
+          AND (coalesce("criBatchIDStop", 0) = 0 OR l."BatchID" <= "criBatchIDStop")
+          AND ("criStartDate" IS NULL OR l."StopDate" >= "criStartDate") AND ("criStopDate" IS NULL OR l."StartDate" <= "criStopDate")
+          AND l."LedgerDate"::date BETWEEN coalesce("criVoucherStartDate", '-infinity') AND coalesce("criVoucherStopDate", 'infinity')
+          AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criUserID", 0) = 0 OR l."UserID" = "criUserID")
+        GROUP BY l."ChildID", l."VoucherID", l."LedgerDate", u."FirstName", u."LastName", l."ProviderID", l."FamilyID", p."PayeeName",
+                 p."ProviderName", p."ProviderAPID", c."LastName", c."FirstName") x
+    WHERE abs(coalesce(x.pct, 100)) >= coalesce("criExcessPercentage", 0)
+    ORDER BY x."ProviderName", x."VoucherID"
+$$;
+
+-- Provider listing by program: the children each provider served in a program over the dates.
+CREATE OR REPLACE FUNCTION "srptProviderListingByProgram"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text, "FamilyID" integer, "FamilyName" text,
+               "StartDate" timestamp, "StopDate" timestamp, "ProgramID" integer, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT x."ProviderID", x."ProviderName", x."ChildID", x."ChildName", x."FamilyID", x."ParentName", x."StartDate", x."StopDate",
+           pr."ProgramID", pr."ProgramName"
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", 0, 0) x
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = x."ScheduleID"
+    JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+    WHERE (coalesce("criProgramID", 0) = 0 OR pr."ProgramID" = "criProgramID")
+      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = pr."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+    ORDER BY pr."ProgramName", x."ProviderName", x."ChildName"
+$$;
+
+-- Provider log notes of the dates, with who wrote and changed them.
+CREATE OR REPLACE FUNCTION "srptProviderLogNotes"("criProviderID" double precision DEFAULT 0, "criLogStartDate" timestamp DEFAULT NULL,
+    "criLogStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "LogDate" timestamp, "LogNotes" text, "EntryDate" timestamp, "UpdateDate" timestamp,
+               "providerNoteType" text, "EntryUserFirstName" text, "EntryUserLastName" text, "UpdateUserFirstName" text, "UpdateUserLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", l."ProviderID", l."LogDate", l."LogNotes", l."EntryDate", l."UpdateDate", t."providerNoteType",
+           eu."FirstName", eu."LastName", uu."FirstName", uu."LastName"
+    FROM "tlnkProviderLog" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tlkpproviderNoteType" t ON t."providerNoteTypeID" = l."ProviderNoteTypeID"
+    LEFT JOIN "tlkpUser" eu ON eu."UserID" = l."EntryUserID"
+    LEFT JOIN "tlkpUser" uu ON uu."UserID" = l."UpdateUserID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+      AND l."LogDate"::date BETWEEN coalesce("criLogStartDate", '-infinity') AND coalesce("criLogStopDate", 'infinity')
+    ORDER BY p."ProviderName", l."LogDate"
+$$;
+
+-- Provider non-operational days of the dates, with the classrooms they close (all when none), the count a provider
+-- and in all.
+CREATE OR REPLACE FUNCTION "srptProviderNonOpDays"("criProviderID" double precision DEFAULT 0, "criTypeID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criClassroomID" double precision DEFAULT 0,
+    "criDivisionID" double precision DEFAULT 0, "criProviderSpecialistID" double precision DEFAULT 0, "criPaymentTechnicianID" double precision DEFAULT 0)
+RETURNS TABLE ("Reimbursed" text, "Reimbursable" text, "NonOperationalDate" timestamp, "Description" text, "NonOperationalPay" boolean,
+               "Classrooms" text, "NonOperationalDayReimbursed" boolean, "NonOperationDayType" text, "ProviderID" integer, "ProviderName" text,
+               "TotalNonopDaysPerProvider" bigint, "GrandTotalNonOpDays" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN coalesce(n."NonOperationalDayReimbursed", false) THEN 'Yes' ELSE 'No' END,
+           CASE WHEN n."NonOperationalPay" THEN 'Yes' ELSE 'No' END, n."NonOperationalDate", n."Description", n."NonOperationalPay",
+           coalesce(cl."ClassName", 'All'), n."NonOperationalDayReimbursed", t."ProviderNonOperationalDayType", n."ProviderID", p."ProviderName",
+           count(*) OVER (PARTITION BY n."ProviderID"), count(*) OVER ()
+    FROM "tlnkProviderNonOperationalDays" n
+    JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = n."ClassroomID"
+    LEFT JOIN "tlkpProviderNonOperationalDayType" t ON t."ProviderNonOperationalDayTypeID" = n."ProviderNonOperationalDayTypeID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR n."ProviderID" = "criProviderID")
+      AND (coalesce("criTypeID", 0) = 0 OR n."ProviderNonOperationalDayTypeID" = "criTypeID")
+      AND n."NonOperationalDate"::date BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+      AND (coalesce("criClassroomID", 0) = 0 OR n."ClassroomID" = "criClassroomID")
+      AND (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
+    ORDER BY p."ProviderName", n."NonOperationalDate"
+$$;
+
+-- Provider enrollment count: each provider's (or classroom's) maximum enrollment against the children scheduled in
+-- the month, and the share of the maximum; a provider with no maximum reads "[Need Max Enrollment]", as the report checks.
+CREATE OR REPLACE FUNCTION "srptproviderEnrollmentCount"("criProviderID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "MaximumEnrollment" text, "ActualEnrollment" bigint,
+               "PercentOfMaxEnrollment" numeric, "GroupByLabel" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."ProviderID", coalesce(nullif(max(coalesce(cl."MaximumEnrollment", p."MaximumEnrollment")), 0)::text, '[Need Max Enrollment]'),
+           count(DISTINCT x."ChildID"),
+           round(count(DISTINCT x."ChildID")::numeric / nullif(max(coalesce(cl."MaximumEnrollment", p."MaximumEnrollment")), 0), 4),
+           to_char("criStartDate", 'FMMonth YYYY')
+    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID" AND coalesce("criClassroomID", 0) <> 0
+    WHERE (coalesce("criProgramID", 0) = 0 AND coalesce("criProgramGroupID", 0) = 0)
+       OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID"
+                  AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID")
+                  AND (coalesce("criProgramGroupID", 0) = 0 OR sd."ProgramID" IN (SELECT g."ProgramID" FROM "tlnkProgramGroupProgram" g WHERE g."ProgramGroupID" = "criProgramGroupID")))
+    GROUP BY p."ProviderName", p."ProviderID"
+    ORDER BY p."ProviderName"
+$$;
+
+-- Provider count: each provider chosen by type, zip codes, status (held in the status dates) and inactive flag
+-- (1 inactive, 0 active, 2 all; inactive is a current status marked inactive), with the children scheduled in the
+-- effective dates and its licensed capacities. GroupBy/SortBy 1 provider type, 2 city, 3 zip code, else none / name.
+CREATE OR REPLACE FUNCTION "srptProviderCount"("criProviderID" double precision DEFAULT 0, "criProviderTypeID" double precision DEFAULT 0,
+    "criZipCodeFrom" text DEFAULT NULL, "criZipCodeTo" text DEFAULT NULL, "criScheduleEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criScheduleEffectiveDateTo" timestamp DEFAULT NULL, "criProviderStatusID" double precision DEFAULT 0,
+    "criProviderStatusDateFrom" timestamp DEFAULT NULL, "criProviderStatusDateTo" timestamp DEFAULT NULL,
+    "criProviderInactive" double precision DEFAULT 2, "criSortBy" double precision DEFAULT 4, "criGroupBy" double precision DEFAULT 4)
+RETURNS TABLE ("ProviderName" text, "City" text, "Phone" text, "ProviderType" text, "EnrollmentCount" bigint, "LicCapInf" text,
+               "LicCapPS" text, "LicCapSA" text, "LicCapFCC" text, "GroupByLabel" text, "GroupBy" text, "ZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."City", p."Phone", t."ProviderType",
+           (SELECT count(DISTINCT sc."ChildID") FROM "tblSchedule" sc WHERE sc."ProviderID" = p."ProviderID"
+              AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(sc."StopDate", 'infinity') >= "criScheduleEffectiveDateFrom")
+              AND ("criScheduleEffectiveDateTo" IS NULL OR sc."StartDate" <= "criScheduleEffectiveDateTo")),
+           p."LicCapInf", p."LicCapPS", p."LicCapSA", p."LicCapFCC",
+           CASE "criGroupBy" WHEN 1 THEN 'Provider Type:' WHEN 2 THEN 'City:' WHEN 3 THEN 'Zip Code:' ELSE '' END,
+           CASE "criGroupBy" WHEN 1 THEN t."ProviderType" WHEN 2 THEN p."City" WHEN 3 THEN p."ZipCode" ELSE '' END,
+           p."ZipCode"
+    FROM "tblProvider" p
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+      AND ("criZipCodeFrom" IS NULL OR p."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR p."ZipCode" <= "criZipCodeTo")
+      AND (coalesce("criProviderStatusID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProviderStatus" s WHERE s."ProviderID" = p."ProviderID"
+             AND s."StatusID" = "criProviderStatusID"
+             AND ("criProviderStatusDateFrom" IS NULL OR coalesce(s."StatusStopDate", 'infinity') >= "criProviderStatusDateFrom")
+             AND ("criProviderStatusDateTo" IS NULL OR s."StatusStartDate" <= "criProviderStatusDateTo")))
+      AND (coalesce("criProviderInactive", 2) NOT IN (0, 1) OR ("criProviderInactive" = 1) = EXISTS (
+             SELECT 1 FROM "tlnkProviderStatus" s JOIN "tlkpProviderStatus" k ON k."ProviderStatusID" = s."StatusID"
+             WHERE s."ProviderID" = p."ProviderID" AND k."ProviderStatusInactive" AND s."StatusStartDate" <= now()
+               AND coalesce(s."StatusStopDate", 'infinity') >= now()))
+    ORDER BY 11, CASE "criSortBy" WHEN 1 THEN t."ProviderType" WHEN 2 THEN p."City" WHEN 3 THEN p."ZipCode" ELSE p."ProviderName" END, 1
+$$;
+
+-- Provider payment RMR alerts of the dates, with who entered and changed them.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentAlertRMR"("criProviderID" double precision DEFAULT 0, "crichildID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderID" integer, "StartDate" timestamp, "LogNotes" text, "EntryDate" timestamp, "UpdateDate" timestamp,
+               "StopDate" timestamp, "EntryUserFirstName" text, "EntryUserLastName" text, "UpdateUserFirstName" text, "UpdateUserLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", a."ProviderID", a."StartDate", a."Description", a."EntryDate", a."UpdateDate", a."StopDate",
+           eu."FirstName", eu."LastName", uu."FirstName", uu."LastName"
+    FROM "tblProviderPaymentRMRAlert" a
+    JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tlkpUser" eu ON eu."UserID" = a."EntryUserID"
+    LEFT JOIN "tlkpUser" uu ON uu."UserID" = a."UpdateUserID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+      AND (coalesce("crichildID", 0) = 0 OR a."ChildID" = "crichildID")
+      AND ("criStartDate" IS NULL OR coalesce(a."StopDate", 'infinity') >= "criStartDate")
+      AND ("criStopDate" IS NULL OR coalesce(a."StartDate", '-infinity') <= "criStopDate")
+    ORDER BY p."ProviderName", a."StartDate"
+$$;
+
+-- Provider direct deposit notification: the lines of a provider's EFT notifications (one notification when its
+-- number is given), with the notice's total, the agency's address and the pay-to address. Each notification is
+-- one group (DuplicateValue).
+CREATE OR REPLACE FUNCTION "srptProviderDirectDepositNotification"("criProviderID" double precision DEFAULT 0, "criEFTNotificationNo" text DEFAULT NULL)
+RETURNS TABLE ("VoucherNumber" text, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text, "Amount" numeric,
+               "CheckTotal" numeric, "DuplicateValue" text, "PayToAddress" text, "PayToCityStateZip" text, "TotalString" text, "PayTo" text,
+               "ProviderAPID" text, "EFTNotificationNo" text, "AgencyCityStateZip" text, "AgencyTelephone" text, "AgencyAddress" text,
+               "CheckDate" timestamp, "ProviderDirectDepositNotificationNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT n."InvoiceNumber", concat_ws(' ', n."DetailDescription1", n."DetailDescription2"), n."PaymentStartDate", n."PaymentStopDate",
+           n."PaymentType", n."InvoiceAmount", sum(n."InvoiceAmount") OVER w, n."EFTNotificationNo"::text, n."ProviderAddress1",
+           n."ProviderCity" || ', ' || n."ProviderState" || ' ' || n."ProviderZipCode",
+           '***' || trim(to_char(sum(n."InvoiceAmount") OVER w, '999,999,990.00')) || '***', n."ProviderName", n."VendorID",
+           n."EFTNotificationNo"::text, a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Address1", n."CheckDate",
+           n."CheckNumber"::text, NULL::bytea
+    FROM "tblProviderDirectDepositNotification" n
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criProviderID", 0) = 0 OR n."ProviderID" = "criProviderID")
+      AND (coalesce("criEFTNotificationNo", '') = '' OR n."EFTNotificationNo"::text = "criEFTNotificationNo")
+    WINDOW w AS (PARTITION BY n."EFTNotificationNo")
+    ORDER BY n."EFTNotificationNo", n."InvoiceNumber"
+$$;
+
+-- Projection summary of a month: by program, what was paid from the fiscal year's start (July 1) through the
+-- month, what waits in the payment queue, and the projection of the rest of the fiscal year: each active
+-- schedule line's full-time rate for each month after the month that the schedule still covers.
+CREATE OR REPLACE FUNCTION "srptProjectionSummary"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "TotalActual" numeric, "TotalPending" numeric, "TotalProjectionRemaining" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date(extract(year FROM "criStartDate")::int - (extract(month FROM "criStartDate") < 7)::int, 7, 1)::timestamp s),
+    pr AS (SELECT p."ProgramID" FROM "tblProgram" p WHERE coalesce("criProgramID", 0) = 0 OR p."ProgramID" = "criProgramID")
+    SELECT pr."ProgramID",
+           (SELECT coalesce(sum(l."Total"), 0) FROM "tblAPLedger" l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+            WHERE l."ProgramID" = pr."ProgramID" AND NOT l."Void" AND l."StartDate" >= fy.s AND l."StartDate" <= "criStopDate"
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")),
+           (SELECT coalesce(sum(q."Total"), 0) FROM "tblProviderPaymentQueue" q JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+            WHERE q."ProgramID" = pr."ProgramID" AND q."StartDate" >= fy.s AND q."StartDate" <= "criStopDate"
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")),
+           (SELECT coalesce(sum(sd."FullTimeRate"), 0) FROM "tblScheduleDetail" sd
+            JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID" JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+            JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+            CROSS JOIN generate_series(date_trunc('month', "criStopDate") + interval '1 month', fy.s + interval '11 months', interval '1 month') m
+            WHERE sd."ProgramID" = pr."ProgramID" AND sc."StartDate" < m + interval '1 month' AND coalesce(sc."StopDate", 'infinity') >= m
+              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID"))
+    FROM pr, fy
+    WHERE coalesce("criProgramID", 0) <> 0 OR EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ProgramID" = pr."ProgramID" AND l."StartDate" >= fy.s)
+    ORDER BY pr."ProgramID"
+$$;
+
+-- The date of a child's n-th dose of a vaccine (its immunization codes, as rptaImmunizations reads them).
+CREATE OR REPLACE FUNCTION "rptdDose"(kid integer, codes text[], n integer)
+RETURNS timestamp LANGUAGE sql STABLE AS $$
+    SELECT ci."ImmunizationDate" FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i ON i."ImmunizationID" = ci."ImmunizationID"
+    WHERE ci."ChildID" = kid AND ci."ImmunizationDate" IS NOT NULL AND (upper(i."ImmunizationCode") LIKE ANY (codes))
+    ORDER BY ci."ImmunizationDate" OFFSET n - 1 LIMIT 1
+$$;
+
+-- Whether a child holds an exemption (ExemptReason 1 personal belief, 2 permanent medical, 3 temporary medical,
+-- 5 IEP) for a vaccine (none: any), in force on the date.
+CREATE OR REPLACE FUNCTION "rptdExempt"(kid integer, reason integer, codes text[], d timestamp)
+RETURNS boolean LANGUAGE sql STABLE AS $$
+    SELECT EXISTS (SELECT 1 FROM "tlnkChildImmunization" ci JOIN "tlkpImmunization" i ON i."ImmunizationID" = ci."ImmunizationID"
+                   WHERE ci."ChildID" = kid AND ci."ExemptReason" = reason AND (codes IS NULL OR upper(i."ImmunizationCode") LIKE ANY (codes))
+                     AND (ci."ExemptStopDate" IS NULL OR ci."ExemptStopDate" >= coalesce(d, now())))
+$$;
+
+-- A flag as the reports compare it: 1 or 0 (none is 0).
+CREATE OR REPLACE FUNCTION "rptdFlag"(b boolean) RETURNS integer LANGUAGE sql IMMUTABLE AS $$ SELECT coalesce(b, false)::int $$;
+
+-- The immunization record (school/child care card) of each child enrolled on the effective date: the dose dates of
+-- each vaccine, the ages at the doses that the requirements count, the exemptions, whether the child care
+-- requirements are met (3 polio, 4 DTP, 1 MMR, 3 hepatitis B, 1 Hib, 1 varicella) and when, the sex and ethnicity.
+CREATE OR REPLACE FUNCTION "srptImmunizationRecord"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "LastName" text, "FirstName" text, "BirthDate" timestamp, "PrimaryLastName" text, "PrimaryFirstName" text,
+               "PrimaryHomePhone" text, "ZipCode" text, "SexMale" integer, "SexFemale" integer, "Hispanic" integer, "White" integer,
+               "Black" integer, "Asian" integer, "AmericanIndian" integer, "NativeHawaiian" integer, "Other" integer, "OtherDescription" text,
+               "Polio1" timestamp, "Polio2" timestamp, "Polio3" timestamp, "Polio4" timestamp, "DTD1" timestamp, "DTD2" timestamp,
+               "DTD3" timestamp, "DTD4" timestamp, "DTD5" timestamp, "DTD6" timestamp, "MMR1" timestamp, "MMR2" timestamp, "HIB1" timestamp,
+               "HIB2" timestamp, "HIB3" timestamp, "HIB4" timestamp, "HEPB1" timestamp, "HEPB2" timestamp, "HEPB3" timestamp,
+               "Varicella1" timestamp, "Varicella2" timestamp, "Polio3Age" integer, "DTD3Age" integer, "DTD4Age" integer, "MMR1Age" integer,
+               "DTD6Age" integer, "PolioPME" integer, "dtdPME" integer, "MMRPME" integer, "HIBPME" integer, "HEPBPME" integer,
+               "VaricellaPME" integer, "HEPaPME" integer, "PBEChildCare" integer, "PBEKtoTwelve" integer, "TMEChildCare" integer,
+               "TMEKtoTwelve" integer, "TME7thGrade" integer, "IEPChildCare" integer, "IEPKtoTwelve" integer, "IEP7thGrade" integer,
+               "INDKtoTwelve" integer, "IND7thGrade" integer, "HOMEKtoTwelve" integer, "HOME7thGrade" integer, "AllReqVacChildCare" integer,
+               "AllReqVacKtoTwelve" integer, "AllReqVac7thGrade" integer, "ReqMetDateChildCare" timestamp, "ReqMetDateKtoTwelve" timestamp,
+               "ReqMetDateSeventhGrade" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH c AS (
+        SELECT c.*, f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryHomePhone", f."ZipCode" fzip, g."GenderCode", e."Ethnicity",
+               "rptdDose"(c."ChildID", '{POLIO%}', 3) p3, "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 4) d4, "rptdDose"(c."ChildID", '{MMR}', 1) m1,
+               "rptdDose"(c."ChildID", '{HEPB,HEB}', 3) h3, "rptdDose"(c."ChildID", '{HIB}', 1) b1, "rptdDose"(c."ChildID", '{VAR,VARICELLA}', 1) v1
+        FROM "tblChild" c
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+        LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+          AND EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID"
+                      AND ("criEffectiveDate" IS NULL OR (s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate")))
+          AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp WHERE cp."ChildID" = c."ChildID" AND cp."ProgramID" = "criProgramID"))
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkChildProgram" cp JOIN "tlnkProgramGroupProgram" g ON g."ProgramID" = cp."ProgramID"
+                                                              WHERE cp."ChildID" = c."ChildID" AND g."ProgramGroupID" = "criProgramGroupID")))
+    SELECT c."ChildID", c."LastName", c."FirstName", c."BirthDate", c."PrimaryLastName", c."PrimaryFirstName", c."PrimaryHomePhone", c.fzip,
+           "rptdFlag"(upper(c."GenderCode") = 'M'), "rptdFlag"(upper(c."GenderCode") = 'F'), "rptdFlag"(c."Ethnicity" ILIKE '%hispanic%'),
+           "rptdFlag"(c."Ethnicity" ILIKE '%white%'), "rptdFlag"(c."Ethnicity" ILIKE '%black%'), "rptdFlag"(c."Ethnicity" ILIKE '%asian%'),
+           "rptdFlag"(c."Ethnicity" ILIKE '%indian%'), "rptdFlag"(c."Ethnicity" ILIKE '%hawaiian%'),
+           "rptdFlag"(c."Ethnicity" !~* 'hispanic|white|black|asian|indian|hawaiian'), c."Ethnicity",
+           "rptdDose"(c."ChildID", '{POLIO%}', 1), "rptdDose"(c."ChildID", '{POLIO%}', 2), c.p3, "rptdDose"(c."ChildID", '{POLIO%}', 4),
+           "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 1), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 2), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 3),
+           c.d4, "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 5), "rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 6),
+           c.m1, "rptdDose"(c."ChildID", '{MMR}', 2), c.b1, "rptdDose"(c."ChildID", '{HIB}', 2), "rptdDose"(c."ChildID", '{HIB}', 3),
+           "rptdDose"(c."ChildID", '{HIB}', 4), "rptdDose"(c."ChildID", '{HEPB,HEB}', 1), "rptdDose"(c."ChildID", '{HEPB,HEB}', 2), c.h3,
+           c.v1, "rptdDose"(c."ChildID", '{VAR,VARICELLA}', 2),
+           extract(year FROM age(c.p3, c."BirthDate"))::int, extract(year FROM age("rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 3), c."BirthDate"))::int,
+           extract(year FROM age(c.d4, c."BirthDate"))::int, extract(year FROM age(c.m1, c."BirthDate"))::int,
+           extract(year FROM age("rptdDose"(c."ChildID", '{DTP,DTAP,DTD}', 6), c."BirthDate"))::int,
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{POLIO%}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{DTP,DTAP,DTD}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{MMR}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HIB}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HEPB,HEB}', "criEffectiveDate")), "rptdFlag"("rptdExempt"(c."ChildID", 2, '{VAR,VARICELLA}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 2, '{HEPA}', "criEffectiveDate")),
+           "rptdFlag"("rptdExempt"(c."ChildID", 1, NULL, "criEffectiveDate")), 0, "rptdFlag"("rptdExempt"(c."ChildID", 3, NULL, "criEffectiveDate")), 0, 0,
+           "rptdFlag"("rptdExempt"(c."ChildID", 5, NULL, "criEffectiveDate")), 0, 0, 0, 0, 0, 0,
+           "rptdFlag"(c.p3 IS NOT NULL AND c.d4 IS NOT NULL AND c.m1 IS NOT NULL AND c.h3 IS NOT NULL AND c.b1 IS NOT NULL AND c.v1 IS NOT NULL), 0, 0,
+           CASE WHEN c.p3 IS NOT NULL AND c.d4 IS NOT NULL AND c.m1 IS NOT NULL AND c.h3 IS NOT NULL AND c.b1 IS NOT NULL AND c.v1 IS NOT NULL
+                THEN greatest(c.p3, c.d4, c.m1, c.h3, c.b1, c.v1) END, NULL::timestamp, NULL::timestamp
+    FROM c
+    ORDER BY c."LastName", c."FirstName"
+$$;
+
+-- Center-based immunization report: each child scheduled with the provider in the dates, its age, the doses of each
+-- vaccine and whether it holds an exemption; the provider's children, those under 3 and those exempt.
+CREATE OR REPLACE FUNCTION "srptImmunizationReport_CenterBased"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ChildName" text, "DetailCounter" bigint, "StartDate" timestamp, "ProviderName" text, "ChildID" integer,
+               "BirthDate" timestamp, "Age" integer, "HepatitusB" bigint, "DTP" bigint, "ChickenPox" bigint, "MMR" bigint, "Polio" bigint,
+               "HIB" bigint, "Waiver" text, "TotalChildren" bigint, "TotalChildrenUnder3" bigint, "TotalWaiver" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (
+        SELECT i.*, c."BirthDate", p."ProviderName", i.pbe OR i.pme OR i.tme OR i.cond OR i.iep w,
+               (SELECT min(s."StartDate") FROM "tblSchedule" s WHERE s."ChildID" = i."ChildID" AND s."ProviderID" = i."ProviderID") sd
+        FROM "rptaImmunizations"(0, 0, 0, coalesce("criProviderID", 0)::int, 0, "criStartDate", "criStopDate") i
+        JOIN "tblChild" c ON c."ChildID" = i."ChildID"
+        JOIN "tblProvider" p ON p."ProviderID" = i."ProviderID")
+    SELECT x."ProviderID", x."LastName" || ', ' || x."FirstName", row_number() OVER (PARTITION BY x."ProviderID" ORDER BY x."LastName", x."FirstName"),
+           x.sd, x."ProviderName", x."ChildID", x."BirthDate", extract(year FROM age(coalesce("criStopDate", now()), x."BirthDate"))::int,
+           x.hepb, x.dtp, x.var, x.mmr, x.polio, x.hib, CASE WHEN x.w THEN 'Yes' ELSE 'No' END,
+           count(*) OVER p, count(*) FILTER (WHERE age(coalesce("criStopDate", now()), x."BirthDate") < interval '3 years') OVER p,
+           count(*) FILTER (WHERE x.w) OVER p
+    FROM x
+    WINDOW p AS (PARTITION BY x."ProviderID")
+    ORDER BY x."ProviderName", 3
+$$;
+
+-- Non-subsidized enrollment agreement: a family's schedules in force on the date, a row a schedule line (its days,
+-- times, rates, payment and rate types, program group), with the family, parents' employers, the child's age and
+-- the provider's kinds of care (preschool, latchkey, school-age capacity). A schedule with no lines keeps one row.
+CREATE OR REPLACE FUNCTION "srptNonSubsidizedEnrollment"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
+               "FamilyAddress" text, "City" text, "State" text, "ZipCode" text, "PrimaryHomePhone" text, "PrimarySSN" text,
+               "PrimaryWorkPhone" text, "SecondarySSN" text, "SecondaryWorkPhone" text, "PrimaryEmployer" text, "PrimaryEmployerAddress" text,
+               "SecondaryEmployer" text, "SecondaryEmployerAddress" text, "AgencyName" text, "PreschoolCenters" boolean, "LatchkeyCenters" boolean,
+               "SchoolAgeCenters" boolean, "ProviderID" integer, "ProviderName" text, "ChildID" integer, "FirstName" text, "LastName" text,
+               "ChildAge" integer, "StartDate" timestamp, "StopDate" timestamp, "ScheduleDetailID" integer, "ProgramGroup" text,
+               "StartTime" timestamp, "StopTime" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean, "FullTimeRate" numeric, "PartTimeRate" numeric, "RateType" text,
+               "PaymentType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."SecondaryFirstName", f."SecondaryLastName", f."Address1", f."City",
+           f."State", f."ZipCode", f."PrimaryHomePhone", f."PrimarySSN", f."PrimaryWorkPhone", f."SecondarySSN", f."SecondaryWorkPhone",
+           pe."CompanyName", concat_ws(', ', pe."Address1", pe."City", pe."State" || ' ' || pe."ZipCode"),
+           se."CompanyName", concat_ws(', ', se."Address1", se."City", se."State" || ' ' || se."ZipCode"),
+           (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1),
+           coalesce(p."LicCapPS", '') NOT IN ('', '0'), coalesce(p."SchoolAgeOption", false), coalesce(p."LicCapSA", '') NOT IN ('', '0'),
+           p."ProviderID", p."ProviderName", c."ChildID", c."FirstName", c."LastName",
+           extract(year FROM age(coalesce("criEffectiveDate", now()), c."BirthDate"))::int, sc."StartDate", sc."StopDate",
+           sd."ScheduleDetailID", pg."ProgramGroup", sd."StartTime", sd."StopTime",
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 1),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 2),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 3),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 4),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 5),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 6),
+           EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" d WHERE d."ScheduleDetailID" = sd."ScheduleDetailID" AND d."DayID" = 7),
+           sd."FullTimeRate", sd."PartTimeRate", rt."RateType", pt."PaymentType"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = sc."ScheduleID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+    LEFT JOIN "tlkpProgramGroup" pg ON pg."ProgramGroupID" = pr."ProgramGroupID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyEmployment" e WHERE e."FamilyID" = f."FamilyID" AND e."ParentTypeID" = 1 ORDER BY e."StartDate" DESC LIMIT 1) pe ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyEmployment" e WHERE e."FamilyID" = f."FamilyID" AND e."ParentTypeID" = 2 ORDER BY e."StartDate" DESC LIMIT 1) se ON true
+    WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND ("criEffectiveDate" IS NULL OR (sc."StartDate" <= "criEffectiveDate" AND coalesce(sc."StopDate", 'infinity') >= "criEffectiveDate"))
+    ORDER BY f."FamilyID", c."LastName", c."FirstName", sd."ScheduleDetailID"
+$$;
+
+-- A family's food program eligibility status on a date: its last income record's food program size and income
+-- against the eligibility table in force (none when the record waives it or no row fits).
+CREATE OR REPLACE FUNCTION "rptdFoodEligibility"(fam integer, d timestamp)
+RETURNS SETOF "tlkpFoodProgramEligibilityStatus" LANGUAGE sql STABLE AS $$
+    SELECT s.* FROM (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = fam AND h."EffectiveDate" <= d
+                     ORDER BY h."EffectiveDate" DESC LIMIT 1) h
+    JOIN "tlkpFoodProgramEligibility" e ON e."FamilySize" = h."FoodProgramSize"
+         AND h."FoodProgramIncomeTotal" BETWEEN coalesce(e."IncomeStart", 0) AND coalesce(e."IncomeStop", 'infinity')
+         AND e."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM "tlkpFoodProgramEligibility" x WHERE x."EffectiveDate" <= d)
+    JOIN "tlkpFoodProgramEligibilityStatus" s ON s."FoodProgramEligibilityStatusID" = e."FoodProgramEligibilityStatusID"
+    WHERE NOT coalesce(h."WaiveFoodProgramEligibility", false)
+    LIMIT 1
+$$;
+
+-- Meal checklist header: the month's weekdays (up to 25), as the day of the month.
+CREATE OR REPLACE FUNCTION "srptMealChecklist_Header"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Day1" text, "Day2" text, "Day3" text, "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text,
+               "Day10" text, "Day11" text, "Day12" text, "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text,
+               "Day19" text, "Day20" text, "Day21" text, "Day22" text, "Day23" text, "Day24" text, "Day25" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d[1], d[2], d[3], d[4], d[5], d[6], d[7], d[8], d[9], d[10], d[11], d[12], d[13], d[14], d[15], d[16], d[17], d[18], d[19],
+           d[20], d[21], d[22], d[23], d[24], d[25]
+    FROM (SELECT array_agg(extract(day FROM g)::int::text ORDER BY g) d
+          FROM generate_series("criStartDate", coalesce("criStopDate", "criStartDate"), interval '1 day') g WHERE extract(isodow FROM g) < 6) x
+$$;
+
+-- Meal checklist: each child scheduled in the month with its classroom and food program eligibility, and for each of
+-- the month's weekdays (as in the header) X when the child attended, A when scheduled and absent.
+CREATE OR REPLACE FUNCTION "srptMealChecklist"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "LastName" text, "FirstName" text,
+               "FoodProgramEligibilityStatus" text, "FoodProgramEligibilityStatusCode" text, "Day1" text, "Day2" text, "Day3" text,
+               "Day4" text, "Day5" text, "Day6" text, "Day7" text, "Day8" text, "Day9" text, "Day10" text, "Day11" text, "Day12" text,
+               "Day13" text, "Day14" text, "Day15" text, "Day16" text, "Day17" text, "Day18" text, "Day19" text, "Day20" text, "Day21" text,
+               "Day22" text, "Day23" text, "Day24" text, "Day25" text)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT x.*, c."LastName", c."FirstName", e."FoodProgramEligibilityStatus", e."FoodProgramEligibilityStatusCode",
+               (SELECT array_agg(CASE WHEN EXISTS (SELECT 1 FROM "tblAttendance" a WHERE a."ChildID" = x."ChildID" AND a."ProviderID" = x."ProviderID"
+                                                   AND a."AttendanceDate"::date = g::date) THEN 'X'
+                                      WHEN g BETWEEN x."StartDate" AND coalesce(x."StopDate", g) THEN 'A' ELSE '' END ORDER BY g)
+                FROM generate_series("criStartDate", "criStopDate", interval '1 day') g WHERE extract(isodow FROM g) < 6) d
+        FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x
+        JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+        LEFT JOIN LATERAL "rptdFoodEligibility"(x."FamilyID", "criStartDate") e ON true
+        WHERE coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+    SELECT k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."LastName", k."FirstName", k."FoodProgramEligibilityStatus",
+           k."FoodProgramEligibilityStatusCode", d[1], d[2], d[3], d[4], d[5], d[6], d[7], d[8], d[9], d[10], d[11], d[12], d[13], d[14], d[15],
+           d[16], d[17], d[18], d[19], d[20], d[21], d[22], d[23], d[24], d[25]
+    FROM k
+    ORDER BY k."ProviderName", k."ClassName", k."FoodProgramEligibilityStatusCode", k."LastName", k."FirstName"
+$$;
+
+-- The provider payment requests the criteria select: each schedule's months (reports-a's rptaTimeSheets) kept by the
+-- variable (1 variable schedules, 0 the others), multiple sites (1 children with more than one provider that month,
+-- 0 one), paperless (1 paperless providers, 0 the others) and previously invoiced (without it, months that have an
+-- attendance sheet already are left out) criteria.
+CREATE OR REPLACE FUNCTION "rptdPaymentRequests"(s timestamp, e timestamp, div double precision, variable double precision, prov double precision,
+    sites double precision, pstart text, pstop text, apid text, ptype double precision, fam double precision, fstart text, fstop text,
+    kid double precision, cstart text, cstop text, sch double precision, prog double precision, tsstart double precision, tsstop double precision,
+    invoiced boolean, paperless double precision)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ProgramID" integer, "MonthStart" date,
+               "MonthStop" date, "TimeSheetID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT t.* FROM "rptaTimeSheets"(s, e, div::int, prov::int, apid, 0, ptype::int, fam::int, kid::int, sch::int, prog::int, 0, pstart, pstop,
+                                     fstart, fstop, cstart, cstop, tsstart::int, tsstop::int, 0, false, false, false, 2) t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce(variable, 2) NOT IN (0, 1) OR (variable = 1) = EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = t."ScheduleID" AND d."Variable"))
+      AND (coalesce(sites, 2) NOT IN (0, 1) OR (sites = 1) = EXISTS (SELECT 1 FROM "tblSchedule" o WHERE o."ChildID" = t."ChildID"
+             AND o."ProviderID" <> t."ProviderID" AND o."StartDate" <= t."MonthStop" AND coalesce(o."StopDate", 'infinity') >= t."MonthStart"))
+      AND (coalesce(paperless, 2) NOT IN (0, 1) OR p."Paperless" = (paperless = 1))
+      AND (coalesce(invoiced, false) OR t."TimeSheetID" IS NULL)
+$$;
+
+-- Provider payment request forms: a row for each week of each request's month (weeks from Sunday), with the child,
+-- family, provider (main or mailing address: PrintAddress 2), the agency, the schedule's authorization and its
+-- regular and evening rates (full-time rate of its lines, evening lines apart) and rate types.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("ScheduleID" integer, "TimeSheetID" integer, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "ProviderType" text,
+               "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ProviderCityStateZip" text,
+               "ProviderPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyCityStateZip" text, "AgencyPhone" text, "AgencyDepartmentPhone" text, "AgencyDepartmentExtension" text, "LogoFile" text,
+               "DivisionLabel" text, "DisplayCode" text, "ParentName" text, "CaseNumber" text, "ChildFamilyID" integer, "ChildName" text,
+               "ChildLastName" text, "ChildFirstName" text, "BirthDate" timestamp, "SchoolID" text, "SeverelyHandicapped" boolean,
+               "AuthorizationStartDate" timestamp, "AuthorizationStopDate" timestamp, "Variable" boolean, "RegularDaytimeRate" numeric,
+               "RegularDaytimeRateType" text, "RegularEveningRate" numeric, "RegularEveningRateType" text, "VacationDaytimeRate" numeric,
+               "VacationDaytimeRateType" text, "VacationEveningRate" numeric, "VacationEveningRateType" text, "RegistrationFee" numeric,
+               "StartDate" timestamp, "ReportMonthYear" text, "WeekNumber" integer, "WeekNo" integer, "WeekString" text, "Barcode" text,
+               "PPRCount" bigint, "LastPage" boolean, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (SELECT * FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+                   "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+                   "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+                   "intPreviouslyInvoiced", "criPaperless")),
+    w AS (SELECT r.*, w.n, greatest(w.ws, r."MonthStart"::timestamp) ws, least(w.ws + interval '6 days', r."MonthStop"::timestamp) we
+          FROM r CROSS JOIN LATERAL (SELECT row_number() OVER (ORDER BY g)::int n, g ws
+                                      FROM generate_series(r."MonthStart" - extract(dow FROM r."MonthStart")::int, r."MonthStop", interval '7 days') g) w)
+    SELECT w."ScheduleID", w."TimeSheetID", p."ProviderID", p."ProviderName", p."ProviderAPID", pt."ProviderType",
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
+           CASE WHEN "criPrintAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" || ', ' || p."MailState" || ' ' || p."MailZipCode"
+                ELSE p."City" || ', ' || p."State" || ' ' || p."ZipCode" END,
+           p."Phone", a."AgencyName", a."Address1", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone",
+           a."DepartmentPhone", a."DepartmentExtension", a."LogoFile", dv."Division", pr."DisplayCode",
+           f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."CaseNumber", f."FamilyID", c."FirstName" || ' ' || c."LastName", c."LastName",
+           c."FirstName", c."BirthDate", c."CaseNumber", false, sc."StartDate", sc."StopDate",
+           EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleID" = sc."ScheduleID" AND d."Variable"),
+           rd."FullTimeRate", rd."RateType", re."FullTimeRate", re."RateType", rd."FullTimeRate", rd."RateType", re."FullTimeRate", re."RateType",
+           NULL::numeric, w."MonthStart"::timestamp, to_char(w."MonthStart", 'FMMonth YYYY'), w.n, w.n,
+           to_char(w.ws, 'MM/DD') || ' - ' || to_char(w.we, 'MM/DD'), '*' || w."ScheduleID" || '-' || to_char(w."MonthStart", 'YYYYMM') || '*',
+           (SELECT count(*) FROM r), w.n = max(w.n) OVER (PARTITION BY w."ScheduleID", w."MonthStart"), NULL::bytea
+    FROM w
+    JOIN "tblProvider" p ON p."ProviderID" = w."ProviderID"
+    JOIN "tblSchedule" sc ON sc."ScheduleID" = w."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = w."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = w."FamilyID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpDivision" dv ON dv."DivisionID" = f."DivisionID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = w."ProgramID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT d."FullTimeRate", t."RateType" FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = d."RateTypeID"
+                       WHERE d."ScheduleID" = sc."ScheduleID" AND NOT d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) rd ON true
+    LEFT JOIN LATERAL (SELECT d."FullTimeRate", t."RateType" FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = d."RateTypeID"
+                       WHERE d."ScheduleID" = sc."ScheduleID" AND d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) re ON true
+    ORDER BY p."ProviderName", c."LastName", c."FirstName", w."MonthStart", w.n
+$$;
+
+-- The number of payment requests (schedule months) the criteria select.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest_Count"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("Count" bigint) LANGUAGE sql STABLE AS $$
+    SELECT count(*) FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+        "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+        "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+        "intPreviouslyInvoiced", "criPaperless")
+$$;
+
+-- The payment requests the criteria select, counted by provider.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentRequest_CountByProvider"("dteStartDate" timestamp DEFAULT NULL, "dteStopDate" timestamp DEFAULT NULL,
+    "intDivisionID" double precision DEFAULT 0, "criVariable" double precision DEFAULT 2, "intProviderID" double precision DEFAULT 0,
+    "criMultipleSites" double precision DEFAULT 2, "varProviderStart" text DEFAULT NULL, "varProviderStop" text DEFAULT NULL,
+    "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "intFamilyID" double precision DEFAULT 0,
+    "varFamilyStart" text DEFAULT NULL, "varFamilyStop" text DEFAULT NULL, "intChildID" double precision DEFAULT 0,
+    "varChildStart" text DEFAULT NULL, "varChildStop" text DEFAULT NULL, "intScheduleID" double precision DEFAULT 0,
+    "intProgramID" double precision DEFAULT 0, "intUserID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT 1,
+    "criTimeSheetIDStart" double precision DEFAULT 0, "criTimeSheetIDStop" double precision DEFAULT 0, "criGenerateHistory" boolean DEFAULT false,
+    "intPreviouslyInvoiced" boolean DEFAULT false, "criCountByProvider" double precision DEFAULT 0, "criPaperless" double precision DEFAULT 2)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ScheduleCount" bigint) LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderID", p."ProviderName", count(*)
+    FROM "rptdPaymentRequests"("dteStartDate", "dteStopDate", "intDivisionID", "criVariable", "intProviderID", "criMultipleSites",
+        "varProviderStart", "varProviderStop", "criProviderAPID", "criProviderTypeID", "intFamilyID", "varFamilyStart", "varFamilyStop",
+        "intChildID", "varChildStart", "varChildStop", "intScheduleID", "intProgramID", "criTimeSheetIDStart", "criTimeSheetIDStop",
+        "intPreviouslyInvoiced", "criPaperless") r
+    JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    GROUP BY p."ProviderID", p."ProviderName"
+    ORDER BY p."ProviderName"
+$$;
+
+-- Independent contractor report header: the agency (the report runs it with no criteria).
+CREATE OR REPLACE FUNCTION "srptIndependentContractors"()
+RETURNS TABLE ("AgencyName" text, "AgencyStreetAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "AgencyPhone" text,
+               "AgencyExtension" text, "FederalIDNumber" text, "EmployerAccountNumber" text, "Contact" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."Extension",
+           a."FederalIDNumber", a."EmployerAccountNumber", a."Contact"
+    FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1
+$$;
+
+-- The independent contractors paid in the dates: providers of the types (a comma list) and classification, reported
+-- as independent contractors (ICReport 1; 0 the others; 2 all), whose payments (current ledger, or the archive for
+-- DataSource 2; garnishments left out when asked) reach the minimum, with the total and the first payment's date as
+-- the contract date; the contract is ongoing while the provider has a schedule past the stop date.
+CREATE OR REPLACE FUNCTION "rptdIndependentContractors"(div double precision, types text, minpay numeric, s timestamp, e timestamp,
+    ic double precision, src double precision, cls double precision, nogarn boolean)
+RETURNS TABLE ("ProviderID" integer, "ProviderTotal" numeric, "ContractDate" timestamp, "OngoingContract" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT l."ProviderID", sum(l."Total"), min(l."StartDate"),
+           EXISTS (SELECT 1 FROM "tblSchedule" sc WHERE sc."ProviderID" = l."ProviderID" AND coalesce(sc."StopDate", 'infinity') > coalesce(e, now()))
+    FROM "rptdLedger"(src) l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce(s, '-infinity') AND coalesce(e, 'infinity')
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(types, '') = '' OR p."ProviderTypeID"::text = ANY (string_to_array(replace(types, ' ', ''), ',')))
+      AND (coalesce(cls, 0) = 0 OR p."ProviderClassificationID" = cls)
+      AND (coalesce(ic, 2) NOT IN (0, 1) OR p."ICReport" = (ic = 1))
+      AND NOT (coalesce(nogarn, false) AND l."ProviderGarnishmentID" IS NOT NULL)
+    GROUP BY l."ProviderID"
+    HAVING sum(l."Total") >= coalesce(minpay, 0)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptIndependentContractors_Prov"("criDivisionID" double precision DEFAULT 0, "criProviderTypeIDs" text DEFAULT NULL,
+    "criMinPaymentAmount" numeric DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criICReport" double precision DEFAULT 2, "criDataSource" double precision DEFAULT 1, "criClassificationID" double precision DEFAULT 0,
+    "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("ProviderName" text, "PayeeName" text, "TaxID" text, "ProviderStreetAddress" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "ContractDate" timestamp, "ProviderTotal" numeric, "OngoingContract" text, "DenialDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", p."PayeeName", p."TaxID", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode",
+           coalesce(p."ContractDate", x."ContractDate"), x."ProviderTotal", CASE WHEN x."OngoingContract" THEN 'Yes' ELSE 'No' END, p."DenialDate"
+    FROM "rptdIndependentContractors"("criDivisionID", "criProviderTypeIDs", "criMinPaymentAmount", "criStartDate", "criStopDate", "criICReport",
+                                      "criDataSource", "criClassificationID", "criExcludeGarnishments") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY p."ProviderName"
+$$;
+
+-- The same contractors as the text export's lines (the agency's federal ID and account, then the contractor).
+CREATE OR REPLACE FUNCTION "srptIndependentContractors_Export"("criDivisionID" double precision DEFAULT 0, "criProviderTypeIDs" text DEFAULT NULL,
+    "criMinPaymentAmount" numeric DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criICReport" double precision DEFAULT 2, "criDataSource" double precision DEFAULT 1, "criClassificationID" double precision DEFAULT 0,
+    "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS TABLE ("FederalIDNumber" text, "EmployerAccountNumber" text, "TaxID" text, "PayeeName" text, "Address" text, "City" text, "State" text,
+               "ZipCode" text, "ContractDate" text, "ProviderTotal" numeric, "OngoingContract" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."FederalIDNumber", a."EmployerAccountNumber", p."TaxID", coalesce(p."PayeeName", p."ProviderName"), p."Address1", p."City", p."State",
+           p."ZipCode", to_char(coalesce(p."ContractDate", x."ContractDate"), 'YYYYMMDD'), x."ProviderTotal", CASE WHEN x."OngoingContract" THEN 'Y' ELSE 'N' END
+    FROM "rptdIndependentContractors"("criDivisionID", "criProviderTypeIDs", "criMinPaymentAmount", "criStartDate", "criStopDate", "criICReport",
+                                      "criDataSource", "criClassificationID", "criExcludeGarnishments") x
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY p."ProviderName"
+$$;
+
+-- Pending cases: each family status of the status code (the application, received on the status's start and
+-- completed on its stop) received in the dates; ApplicationStatus 1 those still open, 2 those completed, else all.
+-- Days pending run to the completion, or to today while open.
+CREATE OR REPLACE FUNCTION "srptPendingCases"("criFamilyID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criStatusCode" text DEFAULT '98', "criApplicationStatus" double precision DEFAULT 0,
+    "criApplicationDateFrom" timestamp DEFAULT NULL, "criApplicationDateTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("CaseNumber" text, "FamilyID" integer, "PrimaryParentName" text, "ProgramName" text, "ApplicationReceivedDate" timestamp,
+               "CompletedDate" timestamp, "DaysPending" integer, "ApplicationStatus" text, "SpecialistID" integer, "SpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."CaseNumber", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName",
+           (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM "tblChild" c JOIN "tlnkChildProgram" cp ON cp."ChildID" = c."ChildID"
+            JOIN "tblProgram" pr ON pr."ProgramID" = cp."ProgramID" WHERE c."FamilyID" = f."FamilyID"),
+           fs."StatusStartDate", fs."StatusStopDate", (coalesce(fs."StatusStopDate", now())::date - fs."StatusStartDate"::date),
+           CASE WHEN fs."StatusStopDate" IS NULL THEN 'Pending' ELSE 'Completed' END, sp."SpecialistID", sp."FirstName" || ' ' || sp."LastName"
+    FROM "tlnkFamilyStatus" fs
+    JOIN "tlkpStatus" st ON st."StatusID" = fs."StatusID"
+    JOIN "tblFamily" f ON f."FamilyID" = fs."FamilyID"
+    LEFT JOIN LATERAL (SELECT s.* FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" s ON s."SpecialistID" = x."SpecialistID"
+                       WHERE x."FamilyID" = f."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE st."StatusCode" = coalesce("criStatusCode", '98')
+      AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = f."FamilyID" AND x."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criApplicationStatus", 0) NOT IN (1, 2) OR (fs."StatusStopDate" IS NULL) = ("criApplicationStatus" = 1))
+      AND fs."StatusStartDate"::date BETWEEN coalesce("criApplicationDateFrom", '-infinity') AND coalesce("criApplicationDateTo", 'infinity')
+    ORDER BY 8, sp."LastName", fs."StatusStartDate"
+$$;
+
+-- Family income calculation sheet of an income record: each income of it (source, member, amount, method) with
+-- the lines that calculate it (pay period, multiplier, weekly hours, amount; MaxRowID counts them), and the
+-- record's totals, size, rank, percentile, the fees of the fee table in force for the family's size and income
+-- (FamilyFeeType 0 both, 1 full time, 2 part time) and its food program eligibility.
+CREATE OR REPLACE FUNCTION "srptIncomeCalculationSheet_carenet"("criIncomeFeeID" double precision DEFAULT 0,
+    "criFamilyFeeSchedule" double precision DEFAULT NULL)
+RETURNS TABLE ("IncomeFeeID" integer, "FamilyID" integer, "PrimaryParent" text, "SecondaryParent" text, "EffectiveDate" timestamp,
+               "FoodProgramCertDate" timestamp, "FamilyFeeEffectiveDate" timestamp, "IncomeAssessment" integer, "IncomeAssessmentDescription" text,
+               "FamilyFeeTypeID" integer, "FamilyFeeType" text, "FamilyFeeSchedule" text, "StateMedian" numeric, "IncomeTotal" numeric,
+               "FoodProgramIncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FTFee" numeric, "PTFee" numeric,
+               "WaiveFee" boolean, "FoodProgramSize" integer, "WaiveFoodProgramEligibility" boolean, "FoodProgramEligibilityStatus" text,
+               "FamilyIncomeID" integer, "IncomeSource" text, "FamilyMemberName" text, "IncomeAmount" numeric, "IncomeCalculationMethod" text,
+               "MaxRowID" bigint, "IncomeDescription" text, "IncomePayPeriod" text, "IncomePayPeriodMultiplierString" text,
+               "CalcWeeklyHoursString" text, "CalcTotalAmount" numeric, "CalcTotalAmountString" text)
+LANGUAGE sql STABLE AS $$
+    SELECT h."IncomeFeeID", h."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           h."EffectiveDate", h."FoodProgramCertDate", h."FamilyFeeEffectiveDate", h."IncomeAssessment", ia."IncomeAssessment",
+           h."FamilyFeeType"::int, CASE h."FamilyFeeType" WHEN 0 THEN 'Full Time and Part Time' WHEN 1 THEN 'Full Time' WHEN 2 THEN 'Part Time' END,
+           coalesce("criFamilyFeeSchedule", f."FamilyFeeSchedule")::text, NULL::numeric, h."IncomeTotal", h."FoodProgramIncomeTotal", h."Size"::int,
+           h."Rank", h."Percentile", fee."FTFee", fee."PTFee", h."WaiveFee", h."FoodProgramSize"::int, h."WaiveFoodProgramEligibility",
+           (SELECT e."FoodProgramEligibilityStatus" FROM "rptdFoodEligibility"(h."FamilyID", h."EffectiveDate") e),
+           i."FamilyIncomeID", src."IncomeSource", i."FamilyMemberName", i."IncomeAmount", m."Description",
+           count(d."FamilyIncomeCalculationDetailID") OVER (PARTITION BY i."FamilyIncomeID"),
+           coalesce(d."IncomeDescription", i."IncomeDescription"), pp."IncomePeriod",
+           trim(to_char(coalesce(d."IncomePayPeriodMultiplier", i."IncomePayPeriodMultiplier"), 'FM999,990.00')),
+           trim(to_char(d."CalcWeeklyHours", 'FM990.00')), coalesce(d."CalcTotalAmount", i."CalcTotalAmount1"),
+           trim(to_char(coalesce(d."CalcTotalAmount", i."CalcTotalAmount1"), 'FM$999,999,990.00'))
+    FROM "tblFamilyIncomeFeeHistory" h
+    JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+    LEFT JOIN "tlkpIncomeAssessment" ia ON ia."IncomeAssessmentID" = h."IncomeAssessment"
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                         AND x."EffectiveDate" <= coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate")
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+    LEFT JOIN "tlnkFamilyIncome" i ON i."IncomeFeeID" = h."IncomeFeeID"
+    LEFT JOIN "tlkpIncomeSource" src ON src."IncomeSourceID" = i."IncomeSourceID"
+    LEFT JOIN "tlnkFamilyIncomeCalculation" c ON c."FamilyIncomeID" = i."FamilyIncomeID"
+    LEFT JOIN "tsysIncomeCalculationMethod" m ON m."ID" = coalesce(c."IncomeCalculationMethod", i."IncomeCalculationMethod")
+    LEFT JOIN "tlnkFamilyIncomeCalculationDetail" d ON d."FamilyIncomeCalculationID" = c."FamilyIncomeCalculationID"
+    LEFT JOIN "tsysIncomePeriod" pp ON pp."ID" = coalesce(d."IncomePayPeriod", i."IncomePayPeriod")
+    WHERE h."IncomeFeeID" = "criIncomeFeeID"
+    ORDER BY i."FamilyIncomeID", d."FamilyIncomeCalculationDetailID"
+$$;
+
+-- The preview's template data: one row naming the report that the developer previews.
+CREATE OR REPLACE FUNCTION "srptTemporaryTemplate"("criReportID" integer DEFAULT 1, "criReportName" text DEFAULT NULL)
+RETURNS TABLE ("ReportID" integer, "ReportName" text) LANGUAGE sql IMMUTABLE AS $$
+    SELECT "criReportID", "criReportName"
+$$;
+
+-- Payments awaiting a voucher (tblProviderPaymentQueue) that the pre-voucher criteria select: control numbers, service
+-- month, submission dates, program and group, provider, APID, type, method of payment (1 check, 2 direct deposit),
+-- child, family, specialist, user, PayFamily, FixedPayments and OnHold (1 only, 0 none, else all).
+CREATE OR REPLACE FUNCTION "rptdQueue"(div double precision, cnfrom text, cnto text, sfrom timestamp, sto timestamp, dfrom timestamp, dto timestamp,
+    prog double precision, pg double precision, prov double precision, apid text, ptype double precision, method double precision,
+    kid double precision, fam double precision, spec double precision, usr double precision, payfam double precision, fixed double precision,
+    hold double precision)
+RETURNS SETOF "tblProviderPaymentQueue" LANGUAGE sql STABLE AS $$
+    SELECT q.* FROM "tblProviderPaymentQueue" q
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    LEFT JOIN "tblScheduleDetail" sd ON sd."ScheduleDetailID" = q."ScheduleDetailID"
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (cnfrom IS NULL OR q."ControlNumber" >= cnfrom) AND (cnto IS NULL OR q."ControlNumber" <= cnto)
+      AND (sfrom IS NULL OR q."StopDate" >= sfrom) AND (sto IS NULL OR q."StartDate" <= sto)
+      AND q."QueueSubmissionDate"::date BETWEEN coalesce(dfrom, '-infinity') AND coalesce(dto, 'infinity')
+      AND (coalesce(prog, 0) = 0 OR q."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = q."ProgramID" AND g."ProgramGroupID" = pg))
+      AND (coalesce(prov, 0) = 0 OR q."ProviderID" = prov) AND (coalesce(apid, '') = '' OR p."ProviderAPID" = apid)
+      AND (coalesce(ptype, 0) = 0 OR p."ProviderTypeID" = ptype)
+      AND (coalesce(method, 0) NOT IN (1, 2) OR coalesce(p."DirectDeposit", false) = (method = 2))
+      AND (coalesce(kid, 0) = 0 OR q."ChildID" = kid) AND (coalesce(fam, 0) = 0 OR q."FamilyID" = fam)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = q."FamilyID" AND x."SpecialistID" = spec))
+      AND (coalesce(usr, 0) = 0 OR q."UserID" = usr)
+      AND (coalesce(payfam, 2) NOT IN (0, 1) OR q."PayFamily" = (payfam = 1))
+      AND (coalesce(fixed, 2) NOT IN (0, 1) OR coalesce(sd."FixedFee", false) = (fixed = 1))
+      AND (coalesce(hold, 2) NOT IN (0, 1) OR q."OnHold" = (hold = 1))
+$$;
+
+-- The pre-voucher: each queued payment with its program, payee (the provider, or the family when paid to the
+-- family), provider, child (age at the service start), case, family's primary specialist and control number; the
+-- number of providers in all. SortBy 1 by payee, else by provider.
+CREATE OR REPLACE FUNCTION "srptPreVoucher"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "ScheduleID" integer, "ControlNumber" text, "StartDate" timestamp, "StopDate" timestamp,
+               "Month" integer, "Year" integer, "PaymentType" text, "CareTime" text, "RateType" text, "Rate" numeric, "Units" numeric,
+               "Total" numeric, "PayWho" text, "PayeeID" integer, "Payee" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text,
+               "ProviderType" text, "ProviderCount" bigint, "ChildID" integer, "ChildName" text, "ChildAge" integer, "CaseNumber" text,
+               "FamilyID" integer, "SpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    WITH q AS (SELECT * FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo",
+                   "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
+                   "criProviderTypeID", "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
+                   "criFixedPayments", "criOnHold"))
+    SELECT q."ProgramID", pr."ProgramName", q."ScheduleID", q."ControlNumber", q."StartDate", q."StopDate", extract(month FROM q."StartDate")::int,
+           extract(year FROM q."StartDate")::int, pt."PaymentType", ct."CareTime", rt."RateType", q."Rate", q."Units", q."Total",
+           CASE WHEN q."PayFamily" THEN 'Family' ELSE 'Provider' END, CASE WHEN q."PayFamily" THEN q."FamilyID" ELSE q."ProviderID" END,
+           CASE WHEN q."PayFamily" THEN f."PrimaryFirstName" || ' ' || f."PrimaryLastName" ELSE coalesce(p."PayeeName", p."ProviderName") END,
+           q."ProviderID", p."ProviderName", p."ProviderAPID", ty."ProviderType", (SELECT count(DISTINCT x."ProviderID") FROM q x),
+           q."ChildID", c."LastName" || ', ' || c."FirstName", extract(year FROM age(q."StartDate", c."BirthDate"))::int, f."CaseNumber",
+           q."FamilyID", (SELECT s."FirstName" || ' ' || s."LastName" FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" s ON s."SpecialistID" = x."SpecialistID"
+                          WHERE x."FamilyID" = q."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1)
+    FROM q
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = q."PaymentTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = q."CareTimeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = q."RateTypeID"
+    ORDER BY pr."ProgramName", CASE WHEN "criSortBy" = 1 THEN coalesce(p."PayeeName", p."ProviderName") END, p."ProviderName", c."LastName", q."StartDate"
+$$;
+
+-- The pre-voucher's grand total and its number of providers.
+CREATE OR REPLACE FUNCTION "srptPreVoucher_GrandTotal"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("GrandTotals" numeric, "ProviderCount" bigint) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(q."Total"), 0), count(DISTINCT q."ProviderID")
+    FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                     "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                     "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+$$;
+
+-- Queued payments that would duplicate a payment made already: the same child and provider, dates that overlap a
+-- payment of the ledger that is not void, with that payment's batch and voucher.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentQueue_DuplicatePayment"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text,
+               "BatchID" integer, "VoucherID" integer, "VoidText" text)
+LANGUAGE sql STABLE AS $$
+    SELECT q."StartDate", q."StopDate", q."ProviderID", p."ProviderName", q."ChildID", c."LastName" || ', ' || c."FirstName", l."BatchID",
+           l."VoucherID", CASE WHEN l."Void" THEN 'Void' ELSE '' END
+    FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                     "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                     "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+    JOIN "tblAPLedger" l ON l."ChildID" = q."ChildID" AND l."ProviderID" = q."ProviderID" AND NOT l."Void"
+         AND l."StartDate" <= q."StopDate" AND l."StopDate" >= q."StartDate"
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+    ORDER BY p."ProviderName", c."LastName", q."StartDate"
+$$;
+
+-- Queued payments the voucher export can't take: the provider has no APID, or the program no department, GL number
+-- or cost center; each with what is missing.
+CREATE OR REPLACE FUNCTION "spVoucherExport_PreVoucherError"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "VendorCode" text,
+               "Department" text, "GLNumber" text, "CostCenter" text, "Error" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (
+        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", p."ProviderAPID", p."ProviderAPID" vc,
+               pr."Department", pr."GLNumber", pr."CostCenter",
+               concat_ws(', ', CASE WHEN coalesce(p."ProviderAPID", '') = '' THEN 'Missing provider APID' END,
+                         CASE WHEN coalesce(pr."Department", '') = '' THEN 'Missing department' END,
+                         CASE WHEN coalesce(pr."GLNumber", '') = '' THEN 'Missing GL number' END,
+                         CASE WHEN coalesce(pr."CostCenter", '') = '' THEN 'Missing cost center' END) err
+        FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                         "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+        JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+        JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID") x
+    WHERE x.err <> ''
+    ORDER BY 4, 2
+$$;
+
+-- The payment entry's pre-voucher: the user's own queued payments, with the last voucher number used for the child.
+CREATE OR REPLACE FUNCTION "srptPreVoucherTS"("criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "ScheduleID" integer, "ControlNumber" text, "StartDate" timestamp, "StopDate" timestamp,
+               "PaymentType" text, "CareTime" text, "RateType" text, "Rate" numeric, "Units" numeric, "Total" numeric, "LastInVoucher" integer,
+               "PayWho" text, "PayeeID" integer, "Payee" text, "ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "FamilyID" integer,
+               "CaseNumber" text, "ChildID" integer, "FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProgramID", x."ProgramName", x."ScheduleID", x."ControlNumber", x."StartDate", x."StopDate", x."PaymentType", x."CareTime",
+           x."RateType", x."Rate", x."Units", x."Total",
+           (SELECT max(l."VoucherID") FROM "tblAPLedger" l WHERE l."ChildID" = x."ChildID" AND l."ProviderID" = x."ProviderID"),
+           x."PayWho", x."PayeeID", x."Payee", x."ProviderID", x."ProviderName", x."ProviderAPID", x."FamilyID", x."CaseNumber", x."ChildID",
+           c."FirstName", c."LastName"
+    FROM "srptPreVoucher"("criUserID" => coalesce("criUserID", -1)) x
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+$$;

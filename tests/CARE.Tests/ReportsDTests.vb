@@ -1,0 +1,185 @@
+Imports System.IO
+Imports System.Text
+Imports CAREData
+
+''' <summary>
+''' Report jobs J181–J212 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' rows back from the file (the PDF stand-in writes each text as "(text) Tj"). The rows are ReportsAData.sql's world
+''' with ReportsDData.sql's additions, under a unique tag; then the calculations the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsDTests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Prov, Prog, Kid, Fam As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        For Each f In {"ReportsAData.sql", "ReportsDData.sql"}
+            Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", f)).Replace("__T__", T))
+        Next
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+        Prog = Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'")
+        Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens the report's form, posts the criteria ("a=b&amp;c=d", {P} the provider, {G} the program, {K} the child, {F} the family, {T} the tag); the file's text.</summary>
+    Private Function Report(path As String, criteria As String) As String
+        Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
+        Dim body = criteria.Replace("{P}", Prov.ToString()).Replace("{G}", Prog.ToString()).Replace("{K}", Kid.ToString()).Replace("{F}", Fam.ToString()).Replace("{T}", T)
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, body))
+    End Function
+
+    Private Sub AssertPdf(file As String, texts As String)
+        Assert.Contains("%PDF", file)
+        For Each s In texts.Replace("{T}", T).Split("|"c)
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Theory>
+    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
+    <InlineData("/Reports/LIC9040Report/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
+    <InlineData("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Provider {T}|1 Main St, Town{T}, CA 95000|Kim Kid{T}")>
+    <InlineData("/Reports/ProviderListingByProgramReport/DisplayReport", "DivisionID=0&ProgramID={G}&StartDate=03/01/2026&StopDate=04/30/2026", "Provider {T}|Kid{T}, Kim|Fam{T}, Pat")>
+    <InlineData("/Reports/ProviderLogNotesReport/DisplayReport", "ProviderID={P}&StartDate=02/01/2026&StopDate=02/28/2026", "Note {T}|Call {T}|System Administrator")>
+    <InlineData("/Reports/PaymentExportLogReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=03/31/2026&DataSource=1", "7001|1234.5600|3/10/2026")>
+    <InlineData("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/01/2026&StopDate=04/30/2026&BatchNumberFrom=2&BatchNumberTo=2", "CASE{T}|CID{T}|G{T}|550.0000")>
+    <InlineData("/Reports/ProviderPaymentAlertRMRReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=12/31/2026", "Over RMR {T}|2/1/2026|2/28/2026|System Administrator")>
+    <InlineData("/Reports/ProviderCountReport/DisplayReport", "ProviderID={P}&GroupBy=2&EffectiveStartDate=01/01/2026&EffectiveStopDate=12/31/2026", "Town{T}|Provider {T}|95000|1")>
+    <InlineData("/Reports/ProviderDirectDepositReport/DisplayReport", "ProviderID={P}&EFTNotificationNo=EFT{T}", "V1|V2|$100.25|$200.50|***300.75***|Payee {T}")>
+    <InlineData("/Reports/ImmunizationRecordReport/DisplayReport", "DivisionID=0&ChildID={K}&EffectiveDate=03/01/2026", "Kid{T},Kim|Fam{T},Pat|5/1/2022 12:00:00|7/1/2022 12:00:00")>
+    <InlineData("/Reports/ImmunizationRecordReport/DisplayReport_CenterBased", "ProviderID={P}&StartDate=03/01/2026&StopDate=03/31/2026", "Kid{T}, Kim|3/1/2022|4|2")>
+    <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
+    <InlineData("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch", "Kid{T}|Free {T}|X|A|27")>
+    Public Sub J181_J184_J185_J186_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+        AssertPdf(Report(path, criteria), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J184_DateChecks()
+        Assert.Contains("You must enter a start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StopDate=02/13/2026"))
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StartDate=02/13/2026&StopDate=02/02/2026"))
+    End Sub
+
+    <Fact>
+    Public Sub J189_MonthlyAttendanceBillingTotals()
+        ' Two days in February (8 and 5 hours): the month's days and hours.
+        AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
+                  "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
+    End Sub
+
+    <Fact>
+    Public Sub J192_OutstandingInvoices_OnlyUnpaidMonths()
+        ' March is paid (voucher 7002), April is not: April's full-time rate is outstanding.
+        AssertPdf(Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=4"), "04/2026|$50.00|Kid{T}, Kim")
+        Assert.DoesNotContain("(03/2026)", Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"))
+    End Sub
+
+    <Fact>
+    Public Sub J196_PaymentSummaryByMonth()
+        AssertPdf(Report("/Reports/PaymentSummaryReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=04/30/2026&DataSource=1&ProgramID={G}"),
+                  "Fam{T}, Pat|111-22-3333|February 2026|March 2026|1784.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J197_PaymentValidation_ExcessPercentage()
+        ' Voucher 7002 pays 550 for 5 units at 100: 10% over; 7001 pays exactly its rate × units.
+        Dim file = Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=5&ProgramID={G}")
+        AssertPdf(file, "7002|550.0000|500.00|10.00")
+        Assert.DoesNotContain("(7001)", file)
+        Assert.DoesNotContain("(7002)", Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=20&ProgramID={G}"))
+    End Sub
+
+    <Fact>
+    Public Sub J203_ProjectionSummary_ActualAndRemaining()
+        ' Paid 1234.56 + 550 since July; April to June remain at the schedule's full-time rate of 50 a month.
+        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|150.0000|0")
+    End Sub
+
+    <Fact>
+    Public Sub J212_ProviderPaymentRequests_SheetsPrintedBeforeCountOnlyWhenAsked()
+        ' February has an attendance sheet already: only March is requested, unless previously printed ones are included.
+        Dim criteria = "DivisionID=0&ProviderID={P}&StartMonth=2&StartYear=2026&StopMonth=3&StopYear=2026"
+        AssertPdf(Report("/Reports/ProviderPaymentRequestReport/DisplayReport", criteria), "Kim Kid{T}|Pat Fam{T}|March 2026|50.0000|CASE{T}")
+        Assert.Contains("""count"":1", Report("/Reports/ProviderPaymentRequestReport/Count", criteria))
+        Assert.Contains("""count"":2", Report("/Reports/ProviderPaymentRequestReport/Count", criteria & "&IncludePreviouslyPrinted=true"))
+        AssertPdf(Report("/Reports/ProviderPaymentRequestReport/PrintCountByProviderReport", criteria), "Provider {T}|1")
+    End Sub
+
+    <Fact>
+    Public Sub J183_IndependentContractors_TotalAgainstMinimum()
+        ' Paid 1234.56 + 550 in 2026: listed over a minimum of 1700, not over 2000; the export prints the same in capitals.
+        Dim criteria = "DivisionID=0&StartDate=01/01/2026&StopDate=12/31/2026&ReportDate=12/31/2026&MinimumPaymentAmount="
+        AssertPdf(Report("/Reports/IndependentContractorReport/DisplayReport", criteria & "1700"), "Provider {T}|Payee {T}|99-{T}|1784.5600|12/31/2026")
+        Assert.Contains("99-" & T.ToUpper() & ",PAYEE " & T.ToUpper() & ",1 MAIN ST,TOWN" & T.ToUpper() & ",CA,95000,20260201,1784.5600,N",
+                        Report("/Reports/IndependentContractorReport/Export", criteria & "1700"))
+        Assert.DoesNotContain("Payee " & T, Report("/Reports/IndependentContractorReport/DisplayReport", criteria & "2000"))
+    End Sub
+
+    <Fact>
+    Public Sub J198_PendingCases_DaysPendingAndStatusFilter()
+        ' Received 2026-01-05, completed 2026-01-25: 20 days; not listed among the applications still pending.
+        Dim criteria = "DivisionID=0&StatusCode=PD{T}&StartDate=01/01/2026&StopDate=01/31/2026"
+        AssertPdf(Report("/Reports/PendingCasesReport/DisplayReport", criteria), "Fam{T}, Pat|CASE{T}|Program {T}|Completed|20")
+        Assert.DoesNotContain("CASE" & T, Report("/Reports/PendingCasesReport/DisplayReport", criteria & "&ApplicationStatus=1"))
+    End Sub
+
+    <Fact>
+    Public Sub J182_IncomeCalculationSheet_FromTheFormAndFromTheFamily()
+        Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
+        Dim texts = "Pat Fam{T}|Wages {T}|Description: Pay 1 {T}|Amount: $1,500.00|Amount: $900.00|$2,400.00"
+        AssertPdf(Report("/Reports/IncomeCalculationSheetReport/DisplayReport", "IncomeFeeID=" & income), texts)
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, "/Reports/IncomeCalculationSheetReport/DisplayReport2?incomeFeeID=" & income, Nothing)), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J200_PreviewAReportClassByName()
+        AssertPdf(Report("/Reports/PreviewReport/DisplayReport", "ReportName=AttendanceSheetReport_Calendar"), "ENROLLMENT/ATTENDANCE AGREEMENT")
+        Assert.Contains("NoSuchReport not found!", Report("/Reports/PreviewReport/DisplayReport", "ReportName=NoSuchReport"))
+    End Sub
+
+    <Theory>
+    <InlineData("DisplayReport", "&ReportFormat=1", "Payee {T}|Kid{T}, Kim|CASE{T}|Sam Spec{T}|300.0000")>
+    <InlineData("DisplayReport", "&ReportFormat=3", "Payee {T}|Kid{T}, Kim|Q{T}|60.0000")>
+    <InlineData("DisplayReport", "&ReportFormat=5", "300.0000|1")>
+    <InlineData("DisplayPreVoucherDuplicateReport", "", "Provider {T}|Kid{T}, Kim|7002|3/1/2026")>
+    <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|Missing department, Missing GL")>
+    Public Sub J201_PreVoucherReportsOfTheQueue(action As String, format As String, texts As String)
+        ' One payment of 5 units at 60 waits for March, which voucher 7002 pays already; its program has no GL data.
+        AssertPdf(Report("/Reports/PreVoucherReport/" & action, "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
+                         "&OnHold=2&SortBy=0&ProviderPageBreak=false" & format), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
+        AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
+        Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
+    End Sub
+
+    <Fact>
+    Public Sub J206_EnrollmentShareOfMaximum()
+        ' One child scheduled against a maximum of 4.
+        AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")
+    End Sub
+
+    <Fact>
+    Public Sub J210_NonOperationalDays_CountedPerProvider()
+        Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
+        AssertPdf(file, "Closed {T}|Holiday {T}|1")
+        Assert.DoesNotContain("Memorial", file)
+    End Sub
+End Class
