@@ -1,7 +1,8 @@
 -- Rows of one test world for the report tests (ReportsCTests.vb); __T__ is replaced by a unique tag. A security group
 -- with one right and an inactive user, a program and a
 -- program it was transferred to, an agency-owned center with a classroom, a family on cash aid in division 1 with one
--- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, and a provider
+-- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, attendance on February 2nd and March 2nd and 3rd and an excused
+-- absence on March 4th, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
 -- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for size 3 (free under 4000,
 -- reduced to 4999.99, base above), the family's
@@ -18,6 +19,8 @@ DECLARE
     pt int := (SELECT coalesce(max("PaymentTypeID"), 0) + 1 FROM "tlkpPaymentType");
     ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
     ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
+    att int := (SELECT coalesce(max("AttendanceID"), 0) + 1 FROM "tblAttendance");
+    abt int := (SELECT coalesce(max("AbsenceTypeID"), 0) + 1 FROM "tlkpAbsenceType");
     grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
 BEGIN
     INSERT INTO "tlkpGroup" ("GroupID", "GroupName", "DisplayLicenseExpirationNotice") VALUES (grp, 'Group __T__', false);
@@ -63,6 +66,13 @@ BEGIN
     INSERT INTO "tsysFamilyFee" ("FamilyFeeID", "FamilySize", "FamilyIncome", "EffectiveDate", "Percentile", "FTFee", "PTFee")
     SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 3, 4000, '2025-07-01', 0, 12.34, 6.17
     WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 3 AND "FamilyIncome" = 4000);
+    INSERT INTO "tblAttendance" ("AttendanceID", "ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "TotalHours", "PaymentTypeID",
+        "Breakfast", "Lunch", "Snack", "Dinner")
+    VALUES (att, kid, prov, cls, '2026-03-02', 8, pt, false, false, false, false), (att + 1, kid, prov, cls, '2026-03-03', 5, pt, false, false, false, false),
+           (att + 2, kid, prov, cls, '2026-02-02', 8, pt, false, false, false, false);
+    INSERT INTO "tlkpAbsenceType" ("AbsenceTypeID", "AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive") VALUES (abt, 'Ill __T__', 'I', true, false);
+    INSERT INTO "tblChildAbsence" ("ChildAbsenceID", "AbsenceTypeID", "ChildID", "AbsenceStartDate", "AbsenceStopDate")
+    VALUES ((SELECT coalesce(max("ChildAbsenceID"), 0) + 1 FROM "tblChildAbsence"), abt, kid, '2026-03-04', '2026-03-04');
     INSERT INTO "tblFixedPayment" ("FixedPaymentID", "ChildID", "ProviderID", "ProgramID", "Description", "Amount", "StartDate", "StopDate", "Recurrence", "PaymentTypeID")
     VALUES ((SELECT coalesce(max("FixedPaymentID"), 0) + 1 FROM "tblFixedPayment"), kid, prov, prog, 'Fixed __T__', 321.45, '2026-01-01', '2026-06-30', 1, pt);
     INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",

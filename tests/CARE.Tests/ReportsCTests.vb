@@ -204,4 +204,19 @@ Public Class ReportsCTests
                   "$1,591.86", "$375.50", "$1,449.08")
         Assert.Contains("""success"":0", Site.GetPage("/Reports/FamilyFeeProjectionReport/ProjectionProcessCancel"))
     End Sub
+    <Fact>
+    Public Sub J171_FENVARIO9516DWithHeader()
+        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Site.Post("/Reports/FENVARIO9516DReport/SaveHeader/" & division, "AgencyName", "Agency " & T, "County", "County " & T, "VendorCode", "V1",
+                  "FENVARIOAnalyst", "Ann", "ContractNumber", "K1")
+        Assert.Contains("value=""County " & T & """", Site.GetPage("/Reports/FENVARIO9516DReport/ModifyHeader/" & division))
+        ' March: 22 weekdays of enrollment, 2 attended (on 2 days of operation) and 1 excused; before it in the fiscal
+        ' year, January and February's 42 weekdays with 1 attended.
+        Dim file = Report("/Reports/FENVARIO9516DReport/DisplayReport", "DataSource", "1", "DivisionID", division, "StartDate", "03/01/2026",
+                          "StopDate", "03/31/2026", "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1")
+        AssertPdf(file, "Program " & T, "Agency " & T, "County " & T, "42", "22", "3")
+        Assert.Equal("1,2,1,2,42,22,1,3", Sql("SELECT concat_ws(',', ""PriorDaysOfOperation"", ""CurrentDaysOfOperation"", ""PriorPeriodDaysOfAttendance"", " &
+            """CurrentDaysOfAttendance"", ""DaysOfEnrollmentPrior"", ""DaysOfEnrollmentCurrent"", ""DaysOfEnrollmentPriorAdjusted"", ""DaysOfEnrollmentCurrentAdjusted"") " &
+            "FROM ""srptFENVARIO9516D""(true, 0, '2026-03-01', '2026-03-31', 0, 0, " & Prov & ", 1)"))
+    End Sub
 End Class

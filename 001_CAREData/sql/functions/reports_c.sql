@@ -771,3 +771,34 @@ LANGUAGE sql AS $$
                     "criProviderID" => "criProviderID", "criStartDate" => "criStartDate", "criStopDate" => "criStopDate", "criUserID" => "criUserID",
                     "criDivisionID" => "criDivisionID", "criSpecialistID" => "criSpecialistID", "criProgramGroupID" => "criProgramGroupID")
 $$;
+
+-- FENVARIO 9516D by program: for the prior period (the fiscal year's start, July 1st, to the day before StartDate)
+-- and the current one (StartDate to StopDate), the days the programs' providers operated (a day any child attended),
+-- the children's days of attendance, days of enrollment (scheduled weekdays) and adjusted days of enrollment (those
+-- attended or excused). Option true reads the current attendance, false the archive; AgencyOwnedCenter 1 keeps
+-- agency-owned centers. The days come from reports_a's rptaAttendanceDays.
+CREATE OR REPLACE FUNCTION "srptFENVARIO9516D"("criOption" boolean DEFAULT true, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1)
+RETURNS TABLE ("ProgramID" integer, "GroupHeader" text, "PriorDaysOfOperation" bigint, "CurrentDaysOfOperation" bigint,
+               "PriorPeriodDaysOfAttendance" bigint, "CurrentDaysOfAttendance" bigint, "DaysOfEnrollmentPrior" bigint,
+               "DaysOfEnrollmentCurrent" bigint, "DaysOfEnrollmentPriorAdjusted" bigint, "DaysOfEnrollmentCurrentAdjusted" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date((extract(year FROM "criStartDate") - CASE WHEN extract(month FROM "criStartDate") < 7 THEN 1 ELSE 0 END)::int, 7, 1)::timestamp s),
+    d AS (SELECT x.*, x.d >= "criStartDate"::date cur
+          FROM fy, "rptaAttendanceDays"(fy.s, "criStopDate", "criDivisionID", 0, "criProviderID", 0, "criProgramGroupID", "criProgramID",
+                                        CASE WHEN coalesce("criOption", true) THEN 1 ELSE 2 END) x
+          JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+          LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+          WHERE (coalesce("criProgramID", 0) = 0 OR x."ProgramID" = "criProgramID")
+            AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+            AND (coalesce("criAgencyOwnedCenter", 1) <> 1 OR pr."AgencyOwnedCenter"))
+    SELECT d."ProgramID", p."ProgramName",
+           count(DISTINCT d.d) FILTER (WHERE NOT cur AND d."Attended"), count(DISTINCT d.d) FILTER (WHERE cur AND d."Attended"),
+           count(*) FILTER (WHERE NOT cur AND d."Attended"), count(*) FILTER (WHERE cur AND d."Attended"),
+           count(*) FILTER (WHERE NOT cur), count(*) FILTER (WHERE cur),
+           count(*) FILTER (WHERE NOT cur AND (d."Attended" OR d."Excused")), count(*) FILTER (WHERE cur AND (d."Attended" OR d."Excused"))
+    FROM d LEFT JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
+    GROUP BY d."ProgramID", p."ProgramName"
+    ORDER BY p."ProgramName"
+$$;
