@@ -802,3 +802,274 @@ LANGUAGE sql STABLE AS $$
     GROUP BY d."ProgramID", p."ProgramName"
     ORDER BY p."ProgramName"
 $$;
+
+-- The family report (ReportFormat 1: families, children and schedules), family mailing labels (2: one row a family) and
+-- provider labels (3: one row a provider). Applied criteria: division, family, specialist, child, program, program
+-- group, provider, provider types (a comma list), classroom, agency-owned center, Spanish, single parent and TANF (1
+-- yes, 2 no), zip codes, first-served, certification start/stop, cash-aid term, ineligibility and schedule dates,
+-- family and child termination (TermShow 1 terminated in From..To, 2 not terminated), family size and income (the
+-- latest income record; a To of 0 is no bound), child age and leave dates. The others are taken and not applied. UseMainAddress 1 prints the
+-- home address, else the mailing address.
+CREATE OR REPLACE FUNCTION "srptFamily"("criDivisionID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL,
+    "criFamilyStatusID" integer DEFAULT NULL,
+    "criFamilyStatusFrom" timestamp DEFAULT NULL,
+    "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" integer DEFAULT NULL,
+    "criNativeLanguageID" integer DEFAULT NULL,
+    "criSpanish" integer DEFAULT NULL,
+    "criSingleParent" integer DEFAULT NULL,
+    "criNeedStatusID" integer DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL,
+    "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" integer DEFAULT NULL,
+    "criTANF" integer DEFAULT NULL,
+    "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL,
+    "criCashAidTermDateFrom" timestamp DEFAULT NULL,
+    "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL,
+    "criFirstServedTo" timestamp DEFAULT NULL,
+    "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL,
+    "criCertStopFrom" timestamp DEFAULT NULL,
+    "criCertStopTo" timestamp DEFAULT NULL,
+    "criZipCodeGroupID" integer DEFAULT NULL,
+    "criFamilyTermShow" integer DEFAULT NULL,
+    "criFamilyTerminationReasonID" integer DEFAULT NULL,
+    "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL,
+    "criIneligibilityDateTo" timestamp DEFAULT NULL,
+    "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL,
+    "criRankFrom" integer DEFAULT NULL,
+    "criRankTo" integer DEFAULT NULL,
+    "criSizeFrom" integer DEFAULT NULL,
+    "criSizeTo" integer DEFAULT NULL,
+    "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL,
+    "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL,
+    "criSpecialNeeds" integer DEFAULT NULL,
+    "criExceptionalNeeds" integer DEFAULT NULL,
+    "criSeverelyHandicapped" integer DEFAULT NULL,
+    "criChildStatusID" integer DEFAULT NULL,
+    "criChildStatusFrom" timestamp DEFAULT NULL,
+    "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" integer DEFAULT NULL,
+    "criAgencyOwnedCenter" integer DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL,
+    "criChildAgeTo" numeric DEFAULT NULL,
+    "criEnrolledStartDate" timestamp DEFAULT NULL,
+    "criEnrolledStopDate" timestamp DEFAULT NULL,
+    "criChildTermShow" integer DEFAULT NULL,
+    "criChildTerminationReasonID" integer DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL,
+    "criChildTermTo" timestamp DEFAULT NULL,
+    "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL,
+    "criChildLOAStopFrom" timestamp DEFAULT NULL,
+    "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criProviderTypeID" text DEFAULT NULL,
+    "criChildEthnicityID" integer DEFAULT NULL,
+    "criChildRaceID" integer DEFAULT NULL,
+    "criSchoolID" integer DEFAULT NULL,
+    "criSchoolTrackID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL,
+    "criScheduleDateFrom" timestamp DEFAULT NULL,
+    "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" integer DEFAULT NULL,
+    "criSortBy" boolean DEFAULT NULL,
+    "criReportFormat" integer DEFAULT NULL,
+    "criUseMainAddress" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyName" text, "FamilyAddress1" text,
+               "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "PrimaryHomePhone" text, "PrimaryCellPhone" text,
+               "PrimaryEmailAddress" text, "PrimarySSN" text, "sFirstName" text, "sLastName" text, "FirstServedDate" timestamp,
+               "CertstartDate" timestamp, "CertStopDate" timestamp, "IneligibilityDate" timestamp, "CashAidTermDate" timestamp,
+               "FamilyTermDate" timestamp, "IncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FamilyFeeType" integer,
+               "CurrentFeeEffectiveDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "TANFDecision" text, "SingleParentDecision" text,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "Childage" integer, "ChildTermDate" timestamp, "SSN" text,
+               "ScheduleID" integer, "Startdate" timestamp, "STopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ClassroomName" text, "ProgramID" integer, "Programname" text, "AgencyOwnedCenterDecision" text, "Address1" text, "Address2" text,
+               "City" text, "State" text, "ZipCode" text, "AgencyHeader" text, "SortOrderID" bigint, "Cri_DivisionName" text, "Cri_FamilyID" integer)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName" fam,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."Address1" ELSE f."MailAddress1" END a1,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."Address2" ELSE f."MailAddress2" END a2,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."City" ELSE f."MailCity" END ci,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."State" ELSE f."MailState" END st,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."ZipCode" ELSE f."MailZipCode" END zi,
+               f."PrimaryHomePhone", f."PrimaryCellPhone", f."PrimaryEmailAddress", f."PrimarySSN", sp."FirstName" sf, sp."LastName" sl,
+               f."FirstServedDate", f."CertStartDate", f."CertStopDate", f."IneligibilityDate", f."CashAidTermDate", f."TermDate" ft,
+               h."IncomeTotal", h."Size"::int sz, h."Rank"::int rk, h."Percentile", h."FamilyFeeType"::int fft, h."FamilyFeeEffectiveDate",
+               ff."FTFee", ff."PTFee", CASE WHEN f."OnAid" THEN 'Yes' ELSE 'No' END tanf, CASE WHEN f."SingleParent" THEN 'Yes' ELSE 'No' END single,
+               c."ChildID", c."FirstName", c."LastName", c."BirthDate", extract(year FROM age(current_date, c."BirthDate"))::int age, c."TermDate" ct, c."SSN",
+               s."ScheduleID", s."StartDate", s."StopDate", pr."ProviderID", pr."ProviderName", pt."ProviderType", cl."ClassName",
+               sd."ProgramID", p."ProgramName", CASE WHEN pr."AgencyOwnedCenter" THEN 'Yes' ELSE 'No' END aoc,
+               pr."Address1" pa1, pr."Address2" pa2, pr."City" pci, pr."State" pst, pr."ZipCode" pzi,
+               (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1) agency,
+               (SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID") div
+        FROM "tblFamily" f
+        LEFT JOIN LATERAL (SELECT x."FirstName", x."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" x ON x."SpecialistID" = fs."SpecialistID"
+                           WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+        LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                           AND x."EffectiveDate" <= h."EffectiveDate" ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) ff ON true
+        LEFT JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+        LEFT JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+             AND s."StartDate" <= coalesce("criScheduleDateTo", 'infinity') AND coalesce(s."StopDate", 'infinity') >= coalesce("criScheduleDateFrom", '-infinity')
+        LEFT JOIN LATERAL (SELECT x."ProgramID" FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID" ORDER BY x."ScheduleDetailID" LIMIT 1) sd ON true
+        LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+        LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = pr."ProviderTypeID"
+        LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criSpanish", 0) NOT IN (1, 2) OR coalesce(f."Spanish", false) = ("criSpanish" = 1))
+          AND (coalesce("criSingleParent", 0) NOT IN (1, 2) OR coalesce(f."SingleParent", false) = ("criSingleParent" = 1))
+          AND (coalesce("criTANF", 0) NOT IN (1, 2) OR coalesce(f."OnAid", false) = ("criTANF" = 1))
+          AND ("criZipCodeFrom" IS NULL OR f."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR f."ZipCode" <= "criZipCodeTo")
+          AND ("criFirstServedFrom" IS NULL OR f."FirstServedDate" >= "criFirstServedFrom") AND ("criFirstServedTo" IS NULL OR f."FirstServedDate" <= "criFirstServedTo")
+          AND ("criCertStartFrom" IS NULL OR f."CertStartDate" >= "criCertStartFrom") AND ("criCertStartTo" IS NULL OR f."CertStartDate" <= "criCertStartTo")
+          AND ("criCertStopFrom" IS NULL OR f."CertStopDate" >= "criCertStopFrom") AND ("criCertStopTo" IS NULL OR f."CertStopDate" <= "criCertStopTo")
+          AND ("criCashAidTermDateFrom" IS NULL OR f."CashAidTermDate" >= "criCashAidTermDateFrom") AND ("criCashAidTermDateTo" IS NULL OR f."CashAidTermDate" <= "criCashAidTermDateTo")
+          AND ("criIneligibilityDateFrom" IS NULL OR f."IneligibilityDate" >= "criIneligibilityDateFrom") AND ("criIneligibilityDateTo" IS NULL OR f."IneligibilityDate" <= "criIneligibilityDateTo")
+          AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate" BETWEEN coalesce("criFamilyTermFrom", '-infinity') AND coalesce("criFamilyTermTo", 'infinity')))
+          AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
+          AND ("criSizeFrom" IS NULL OR h."Size" >= "criSizeFrom") AND (coalesce("criSizeTo", 0) = 0 OR h."Size" <= "criSizeTo")
+          AND ("criIncomeTotalFrom" IS NULL OR h."IncomeTotal" >= "criIncomeTotalFrom") AND (coalesce("criIncomeTotalTo", 0) = 0 OR h."IncomeTotal" <= "criIncomeTotalTo")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+          AND (coalesce("criProviderTypeID", '') IN ('', '0') OR pr."ProviderTypeID"::text = ANY (string_to_array(replace("criProviderTypeID", ' ', ''), ',')))
+          AND (coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+          AND ("criChildAgeFrom" IS NULL OR extract(year FROM age(current_date, c."BirthDate")) >= "criChildAgeFrom")
+          AND ("criChildAgeTo" IS NULL OR extract(year FROM age(current_date, c."BirthDate")) <= "criChildAgeTo")
+          AND (coalesce("criChildTermShow", 0) <> 1 OR (c."TermDate" IS NOT NULL AND c."TermDate" BETWEEN coalesce("criChildTermFrom", '-infinity') AND coalesce("criChildTermTo", 'infinity')))
+          AND (coalesce("criChildTermShow", 0) <> 2 OR c."TermDate" IS NULL)
+          AND ("criChildLOAStartFrom" IS NULL OR c."LOAStartDate" >= "criChildLOAStartFrom") AND ("criChildLOAStartTo" IS NULL OR c."LOAStartDate" <= "criChildLOAStartTo")
+          AND ("criChildLOAStopFrom" IS NULL OR c."LOAStopDate" >= "criChildLOAStopFrom") AND ("criChildLOAStopTo" IS NULL OR c."LOAStopDate" <= "criChildLOAStopTo"))
+    SELECT DISTINCT ON (CASE coalesce("criReportFormat", 1) WHEN 2 THEN r."FamilyID"::text WHEN 3 THEN r."ProviderID"::text
+                        ELSE r."FamilyID" || '-' || coalesce(r."ChildID", 0) || '-' || coalesce(r."ScheduleID", 0) END)
+           r."FamilyID", r."PrimaryFirstName", r."PrimaryLastName", r.fam, r.a1, r.a2, r.ci, r.st, r.zi, r."PrimaryHomePhone", r."PrimaryCellPhone",
+           r."PrimaryEmailAddress", r."PrimarySSN", r.sf, r.sl, r."FirstServedDate", r."CertStartDate", r."CertStopDate", r."IneligibilityDate",
+           r."CashAidTermDate", r.ft, r."IncomeTotal", r.sz, r.rk, r."Percentile", r.fft, r."FamilyFeeEffectiveDate", r."FTFee", r."PTFee", r.tanf, r.single,
+           r."ChildID", r."FirstName", r."LastName", r."BirthDate", r.age, r.ct, r."SSN", r."ScheduleID", r."StartDate", r."StopDate", r."ProviderID",
+           r."ProviderName", r."ProviderType", r."ClassName", r."ProgramID", r."ProgramName", r.aoc, r.pa1, r.pa2, r.pci, r.pst, r.pzi, r.agency,
+           row_number() OVER (), r.div, "criFamilyID"
+    FROM r
+    WHERE coalesce("criReportFormat", 1) <> 3 OR r."ProviderID" IS NOT NULL
+    ORDER BY CASE coalesce("criReportFormat", 1) WHEN 2 THEN r."FamilyID"::text WHEN 3 THEN r."ProviderID"::text
+             ELSE r."FamilyID" || '-' || coalesce(r."ChildID", 0) || '-' || coalesce(r."ScheduleID", 0) END
+$$;
+
+-- The same with the provider type as one ID (the export sends the integer field ProviderTypeID).
+CREATE OR REPLACE FUNCTION "srptFamily"("criProviderTypeID" integer, "criDivisionID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL,
+    "criFamilyStatusID" integer DEFAULT NULL,
+    "criFamilyStatusFrom" timestamp DEFAULT NULL,
+    "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" integer DEFAULT NULL,
+    "criNativeLanguageID" integer DEFAULT NULL,
+    "criSpanish" integer DEFAULT NULL,
+    "criSingleParent" integer DEFAULT NULL,
+    "criNeedStatusID" integer DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL,
+    "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" integer DEFAULT NULL,
+    "criTANF" integer DEFAULT NULL,
+    "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL,
+    "criCashAidTermDateFrom" timestamp DEFAULT NULL,
+    "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL,
+    "criFirstServedTo" timestamp DEFAULT NULL,
+    "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL,
+    "criCertStopFrom" timestamp DEFAULT NULL,
+    "criCertStopTo" timestamp DEFAULT NULL,
+    "criZipCodeGroupID" integer DEFAULT NULL,
+    "criFamilyTermShow" integer DEFAULT NULL,
+    "criFamilyTerminationReasonID" integer DEFAULT NULL,
+    "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL,
+    "criIneligibilityDateTo" timestamp DEFAULT NULL,
+    "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL,
+    "criRankFrom" integer DEFAULT NULL,
+    "criRankTo" integer DEFAULT NULL,
+    "criSizeFrom" integer DEFAULT NULL,
+    "criSizeTo" integer DEFAULT NULL,
+    "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL,
+    "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL,
+    "criSpecialNeeds" integer DEFAULT NULL,
+    "criExceptionalNeeds" integer DEFAULT NULL,
+    "criSeverelyHandicapped" integer DEFAULT NULL,
+    "criChildStatusID" integer DEFAULT NULL,
+    "criChildStatusFrom" timestamp DEFAULT NULL,
+    "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" integer DEFAULT NULL,
+    "criAgencyOwnedCenter" integer DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL,
+    "criChildAgeTo" numeric DEFAULT NULL,
+    "criEnrolledStartDate" timestamp DEFAULT NULL,
+    "criEnrolledStopDate" timestamp DEFAULT NULL,
+    "criChildTermShow" integer DEFAULT NULL,
+    "criChildTerminationReasonID" integer DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL,
+    "criChildTermTo" timestamp DEFAULT NULL,
+    "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL,
+    "criChildLOAStopFrom" timestamp DEFAULT NULL,
+    "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criChildEthnicityID" integer DEFAULT NULL,
+    "criChildRaceID" integer DEFAULT NULL,
+    "criSchoolID" integer DEFAULT NULL,
+    "criSchoolTrackID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL,
+    "criScheduleDateFrom" timestamp DEFAULT NULL,
+    "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" integer DEFAULT NULL,
+    "criSortBy" boolean DEFAULT NULL,
+    "criReportFormat" integer DEFAULT NULL,
+    "criUseMainAddress" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyName" text, "FamilyAddress1" text,
+               "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "PrimaryHomePhone" text, "PrimaryCellPhone" text,
+               "PrimaryEmailAddress" text, "PrimarySSN" text, "sFirstName" text, "sLastName" text, "FirstServedDate" timestamp,
+               "CertstartDate" timestamp, "CertStopDate" timestamp, "IneligibilityDate" timestamp, "CashAidTermDate" timestamp,
+               "FamilyTermDate" timestamp, "IncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FamilyFeeType" integer,
+               "CurrentFeeEffectiveDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "TANFDecision" text, "SingleParentDecision" text,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "Childage" integer, "ChildTermDate" timestamp, "SSN" text,
+               "ScheduleID" integer, "Startdate" timestamp, "STopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ClassroomName" text, "ProgramID" integer, "Programname" text, "AgencyOwnedCenterDecision" text, "Address1" text, "Address2" text,
+               "City" text, "State" text, "ZipCode" text, "AgencyHeader" text, "SortOrderID" bigint, "Cri_DivisionName" text, "Cri_FamilyID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptFamily"("criDivisionID" => "criDivisionID", "criFamilyID" => "criFamilyID", "criSpecialistID" => "criSpecialistID", "criFamilyStatusID" => "criFamilyStatusID", "criFamilyStatusFrom" => "criFamilyStatusFrom", "criFamilyStatusTo" => "criFamilyStatusTo", "criEthnicityID" => "criEthnicityID", "criNativeLanguageID" => "criNativeLanguageID", "criSpanish" => "criSpanish", "criSingleParent" => "criSingleParent", "criNeedStatusID" => "criNeedStatusID", "criNeedStatusStartDate" => "criNeedStatusStartDate", "criNeedStatusStopDate" => "criNeedStatusStopDate", "criEligibilityID" => "criEligibilityID", "criTANF" => "criTANF", "criZipCodeFrom" => "criZipCodeFrom", "criZipCodeTo" => "criZipCodeTo", "criCashAidTermDateFrom" => "criCashAidTermDateFrom", "criCashAidTermDateTo" => "criCashAidTermDateTo", "criFirstServedFrom" => "criFirstServedFrom", "criFirstServedTo" => "criFirstServedTo", "criCertStartFrom" => "criCertStartFrom", "criCertStartTo" => "criCertStartTo", "criCertStopFrom" => "criCertStopFrom", "criCertStopTo" => "criCertStopTo", "criZipCodeGroupID" => "criZipCodeGroupID", "criFamilyTermShow" => "criFamilyTermShow", "criFamilyTerminationReasonID" => "criFamilyTerminationReasonID", "criFamilyTermFrom" => "criFamilyTermFrom", "criFamilyTermTo" => "criFamilyTermTo", "criIneligibilityDateFrom" => "criIneligibilityDateFrom", "criIneligibilityDateTo" => "criIneligibilityDateTo", "criIncomeTotalFrom" => "criIncomeTotalFrom", "criIncomeTotalTo" => "criIncomeTotalTo", "criRankFrom" => "criRankFrom", "criRankTo" => "criRankTo", "criSizeFrom" => "criSizeFrom", "criSizeTo" => "criSizeTo", "criPercentileFrom" => "criPercentileFrom", "criPercentileTo" => "criPercentileTo", "criCurrentFeeEffectiveDateFrom" => "criCurrentFeeEffectiveDateFrom", "criCurrentFeeEffectiveDateTo" => "criCurrentFeeEffectiveDateTo", "criChildID" => "criChildID", "criProgramID" => "criProgramID", "criProgramGroupID" => "criProgramGroupID", "criSpecialNeeds" => "criSpecialNeeds", "criExceptionalNeeds" => "criExceptionalNeeds", "criSeverelyHandicapped" => "criSeverelyHandicapped", "criChildStatusID" => "criChildStatusID", "criChildStatusFrom" => "criChildStatusFrom", "criChildStatusTo" => "criChildStatusTo", "criProtectiveServices" => "criProtectiveServices", "criAgencyOwnedCenter" => "criAgencyOwnedCenter", "criChildAgeFrom" => "criChildAgeFrom", "criChildAgeTo" => "criChildAgeTo", "criEnrolledStartDate" => "criEnrolledStartDate", "criEnrolledStopDate" => "criEnrolledStopDate", "criChildTermShow" => "criChildTermShow", "criChildTerminationReasonID" => "criChildTerminationReasonID", "criChildTermFrom" => "criChildTermFrom", "criChildTermTo" => "criChildTermTo", "criChildLOAStartFrom" => "criChildLOAStartFrom", "criChildLOAStartTo" => "criChildLOAStartTo", "criChildLOAStopFrom" => "criChildLOAStopFrom", "criChildLOAStopTo" => "criChildLOAStopTo", "criProviderTypeID" => "criProviderTypeID"::text, "criChildEthnicityID" => "criChildEthnicityID", "criChildRaceID" => "criChildRaceID", "criSchoolID" => "criSchoolID", "criSchoolTrackID" => "criSchoolTrackID", "criProviderID" => "criProviderID", "criScheduleDateFrom" => "criScheduleDateFrom", "criScheduleDateTo" => "criScheduleDateTo", "criClassroomID" => "criClassroomID", "criSortBy" => "criSortBy", "criReportFormat" => "criReportFormat", "criUseMainAddress" => "criUseMainAddress", "criExport" => "criExport")
+$$;
+
+-- A family's employment for the family report's employment sub-report.
+CREATE OR REPLACE FUNCTION "srptFamily_Employment"("criFamilyID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyEmploymentID" integer, "ParentType" text, "CompanyName" text, "IndustryType" text, "EffectiveStartDate" timestamp,
+               "EffectiveStopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT e."FamilyEmploymentID", CASE e."ParentTypeID" WHEN 2 THEN 'Secondary' ELSE 'Primary' END, e."CompanyName", i."IndustryType",
+           e."StartDate", e."StopDate"
+    FROM "tblFamilyEmployment" e LEFT JOIN "tlkpIndustryType" i ON i."IndustryTypeID" = e."IndustryTypeID"
+    WHERE e."FamilyID" = "criFamilyID"
+    ORDER BY e."ParentTypeID", e."StartDate"
+$$;
