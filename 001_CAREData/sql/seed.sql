@@ -436,7 +436,11 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
 
--- reports-c: the security object that the family fee payment receipt report names.
+-- reports-c: the security object that the family fee payment receipt report names, and the family fee statement's
+-- layout (0: the standard statement), which the statement report compares without a default.
+INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'FamilyFeeStatement', '0'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'FamilyFeeStatement');
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');

@@ -220,14 +220,14 @@ Public Class ReportsCTests
             "FROM ""srptFENVARIO9516D""(true, 0, '2026-03-01', '2026-03-31', 0, 0, " & Prov & ", 1)"))
     End Sub
     <Theory>
-    <InlineData("1", "Pat")>
-    <InlineData("2", "Pat Fam")>
-    <InlineData("3", "Provider ")>
+    <InlineData("1", "Fam{0}, Pat")>
+    <InlineData("2", "Pat Fam{0}")>
+    <InlineData("3", "Provider {0}")>
     Public Sub J164_FamilyReportAndMailingLabels(format As String, name As String)
         Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", format, "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
                           "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true", "ShowSchedules", "true")
         Assert.Contains("%PDF", file)
-        Assert.Contains(name & If(format = "1", "", T), file)
+        Assert.Contains(String.Format(name, T), file)
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
 End Class

@@ -1073,3 +1073,55 @@ LANGUAGE sql STABLE AS $$
     WHERE e."FamilyID" = "criFamilyID"
     ORDER BY e."ParentTypeID", e."StartDate"
 $$;
+
+-- A family's statement: the A/R ledger lines in the period (charges positive, payments and credits negative), each
+-- with the running balance after the balance brought forward (PriorCharges: the lines before StartDate); the period's
+-- charges (CurrentCharges); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
+-- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
+-- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+    "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT 0, "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT NULL, "criVoid" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL,
+    "criLimitToProgram" boolean DEFAULT false, "criReferenceNum" text DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaperless" integer DEFAULT 2)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "FamilyAddress" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+               "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text, "ACity" text, "AState" text,
+               "AZipCode" text, "AgencyCityStZip" text, "StatementStart" timestamp, "StatementStop" timestamp, "ProgramID" integer,
+               "InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric,
+               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, coalesce(l."InvoiceDate", l."LedgerDate") d FROM "tblARLedger" l
+        WHERE coalesce(l."Void", false) = (coalesce("criVoid", 0) = 1)
+          AND (coalesce("criInvoiceID", 0) = 0 OR l."InvoiceID" = "criInvoiceID")
+          AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID")
+          AND (NOT coalesce("criLimitToProgram", false) OR coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+          AND ("criReferenceNum" IS NULL OR l."ReferenceNo" = "criReferenceNum")),
+    fam AS (
+        SELECT f.*, coalesce((SELECT sum(l."Total") FROM l WHERE l."FamilyID" = f."FamilyID" AND l.d < "criStartDate"), 0) prior,
+               coalesce((SELECT sum(l."Total") FROM l WHERE l."FamilyID" = f."FamilyID" AND l.d <= coalesce("criStopDate", 'infinity')), 0) bal
+        FROM "tblFamily" f
+        WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criFamilyTerminatedStatus", 0) <> 0 OR f."TermDate" IS NULL)
+          AND (coalesce("criFamilyTerminatedStatus", 0) <> 2 OR f."TermDate" IS NOT NULL)
+          AND (coalesce("criPaperless", 2) NOT IN (0, 1) OR coalesce(f."Paperless", false) = ("criPaperless" = 1))
+          AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM l WHERE l."FamilyID" = f."FamilyID" AND l."ProgramID" = "criProgramID"))
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID")))
+    SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode",
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           a."AgencyName", a."Address1", a."Phone", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
+           "criStartDate", "criStopDate", l."ProgramID", l."InvoiceID", l."InvoiceDate", to_char(l.d, 'MM/DD/YYYY'), coalesce(l."Description", t."TransactionType"),
+           CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, CASE WHEN l."Total" < 0 THEN -l."Total" ELSE 0 END,
+           f.prior + sum(l."Total") OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID"), f.prior,
+           sum(CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END) OVER (PARTITION BY f."FamilyID"), f."PaymentPlanDate",
+           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
+    FROM fam f
+    JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = coalesce(nullif("criAgencyID", 0), (SELECT min(x."AgencyID") FROM "tblAgency" x))
+    WHERE (coalesce("criBalanceType", 0) <> 1 OR f.bal > 0) AND (coalesce("criBalanceType", 0) <> 2 OR f.bal < 0)
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", l.d, l."LedgerID"
+$$;
