@@ -1,6 +1,6 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, a queued payment for March (control number Q__T__, which voucher 7002 pays already), the income record's wages of 2400 in two calculation lines (1,500 and 900), a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, a family fee of 50 for March, a queued payment for March (control number Q__T__, which voucher 7002 pays already), the income record's wages of 2400 in two calculation lines (1,500 and 900), a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -71,5 +71,10 @@ BEGIN
         "InExcessOfMonthlyRMR", "OnHold", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
     SELECT (SELECT coalesce(max("QueueID"), 0) + 1 FROM "tblProviderPaymentQueue"), '2026-04-02', 'Q__T__', 1, l."FamilyID", l."ChildID", l."ProgramID",
            l."ScheduleID", NULL, prov, '2026-03-01', '2026-03-31', l."PaymentTypeID", 0, 0, 60, 5, 300, false, false, false, false, false, false, false
+    FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
+    INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
+        "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
+    SELECT (SELECT max("LedgerID") + 1 FROM "tblARLedger"), '2026-03-01', 1, 9500, '2026-03-01', l."FamilyID", l."ChildID", l."ProgramID", prov,
+           '2026-03-01', '2026-03-31', 50, (SELECT "TransactionTypeID" FROM "tlkpTransactionType" WHERE "TransactionType" = 'Fee __T__'), 'Fee March __T__', 1, false
     FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
 END $$;

@@ -170,6 +170,19 @@ Public Class ReportsDTests
         Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
     End Sub
 
+    <Theory>
+    <InlineData("0", "Payee {T}|AP{T}|April 2026|550.0000")>
+    <InlineData("1", "Payee {T}|99-{T}|Program {T}|600.0000|50.0000|550.0000")>
+    <InlineData("2", "Fam{T}, Pat|Kid{T}, Kim|5.0000|600.0000|50.0000|550.0000")>
+    <InlineData("3", "Payee {T}|Fam{T}, Pat|Kid{T}, Kim|550.0000|50.0000")>
+    <InlineData("4", "April 2026|600.0000|50.0000|550.0000")>
+    <InlineData("5", "Program {T}|600.0000|50.0000|550.0000")>
+    Public Sub J194_PaymentInvoiceVoucherLayouts_FeesTakenOffTheCost(format As String, texts As String)
+        ' April's voucher pays 550 for March, whose family fee is 50: the cost of care is 600.
+        AssertPdf(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
+                         "&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026"), texts)
+    End Sub
+
     <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.

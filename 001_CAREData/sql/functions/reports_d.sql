@@ -1067,3 +1067,200 @@ LANGUAGE sql STABLE AS $$
     FROM "srptPreVoucher"("criUserID" => coalesce("criUserID", -1)) x
     JOIN "tblChild" c ON c."ChildID" = x."ChildID"
 $$;
+
+-- The agency's logo and the invoice signature (none when no image is stored).
+CREATE OR REPLACE FUNCTION "srptAgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
+$$;
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCareInvoice_Signature"() RETURNS TABLE ("Signature1" bytea) LANGUAGE sql STABLE AS $$
+    SELECT i."Signature1" FROM "tblAgencyImage" i WHERE i."Signature1" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
+$$;
+
+-- The vouchered payments (tblAPLedger, not void) that the payment invoice / voucher criteria select: voucher dates,
+-- service dates, the family's specialist, method of payment (1 check, 2 direct deposit), division, provider types (a
+-- comma list), provider, program group, program and user; each with the family fee charged for its child's month
+-- of care (A/R fees, transaction code F), the care category of its provider (ProviderCategory 1 center based,
+-- 2 family child care, else exempt) and its technician.
+CREATE OR REPLACE FUNCTION "rptdVouchers"(s timestamp, e timestamp, ss timestamp, se timestamp, spec double precision, method double precision,
+    div double precision, types text, prov double precision, pg double precision, prog double precision, usr double precision)
+RETURNS TABLE (l "tblAPLedger", "Fee" numeric, "Category" text, "Technician" text, "MethodOfPayment" text, "SpecialistID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT l, round(coalesce((SELECT sum(a."Total") FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
+                        WHERE t."TransactionTypeCode" = 'F' AND NOT a."Void" AND a."ChildID" = l."ChildID" AND a."ProgramID" = l."ProgramID"
+                          AND date_trunc('month', a."StartDate") = date_trunc('month', l."StartDate")), 0)
+                 / count(*) OVER (PARTITION BY l."ChildID", l."ProgramID", date_trunc('month', l."StartDate")), 4),
+           CASE p."ProviderCategory" WHEN 1 THEN 'CenterBased' WHEN 2 THEN 'FamilyCare' ELSE 'Exempt' END,
+           (SELECT u."FirstName" || ' ' || u."LastName" FROM "tlkpUser" u WHERE u."UserID" = p."PaymentTechnician"),
+           CASE WHEN l."DirectDepositExport" OR coalesce(p."DirectDeposit", false) THEN 'Direct Deposit' ELSE 'Check' END, fs."SpecialistID"
+    FROM "tblAPLedger" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN LATERAL (SELECT x."SpecialistID" FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = l."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) fs ON true
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce(s, '-infinity') AND coalesce(e, 'infinity')
+      AND (ss IS NULL OR l."StopDate" >= ss) AND (se IS NULL OR l."StartDate" <= se)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = l."FamilyID" AND x."SpecialistID" = spec))
+      AND (coalesce(method, 0) NOT IN (1, 2) OR (l."DirectDepositExport" OR coalesce(p."DirectDeposit", false)) = (method = 2))
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(types, '') = '' OR p."ProviderTypeID"::text = ANY (string_to_array(replace(types, ' ', ''), ',')))
+      AND (coalesce(prov, 0) = 0 OR l."ProviderID" = prov)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = pg))
+      AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog)
+      AND (coalesce(usr, 0) = 0 OR l."UserID" = usr)
+$$;
+
+-- The payment invoice / voucher layouts over those payments: Subtotal is the cost of care, Fees the family fees
+-- taken off it, Total what was paid (Subtotal = Total + Fees); the voucher month is the month of the voucher date.
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_PayVoucher"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderAPID" text, "ProviderTypeAndID" text,
+               "PaymentMethod" text, "VoucherMonthYear" text, "Line" bigint, "Resource" text, "Amount" numeric, "ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT (x.l)."ProviderID" prov, (x.l)."ProgramID" prog, date_trunc('month', (x.l)."LedgerDate") m, x."MethodOfPayment", (x.l)."Total" t
+               FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", p."ProviderID", p."ProviderName", coalesce(p."PayeeName", p."ProviderName"), p."ProviderAPID",
+           concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"), to_char(v.m, 'FMMonth YYYY'),
+           row_number() OVER (PARTITION BY p."ProviderID", v.m ORDER BY pr."ProgramName"), coalesce(pr."GLNumber", pr."ProgramName"), sum(v.t),
+           (SELECT count(DISTINCT y.prov) FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = v.prog
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", p."ProviderID", p."ProviderName", p."PayeeName", p."ProviderAPID", pt."ProviderType", v.m, pr."ProgramName", pr."GLNumber"
+    ORDER BY p."ProviderName", v.m, 9
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentList"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("VoucherMonthYear" text, "ProviderID" integer, "ProviderName" text, "MethodOfPayment" text, "Technician" text, "FamilyID" integer,
+               "FamilyName" text, "SpecialistID" integer, "ChildID" integer, "ChildName" text, "ProgramCode" text, "Hours" numeric,
+               "Subtotal" numeric, "Fees" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(date_trunc('month', (x.l)."LedgerDate"), 'FMMonth YYYY'), p."ProviderID", p."ProviderName", x."MethodOfPayment", x."Technician",
+           f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", x."SpecialistID", c."ChildID", c."LastName" || ', ' || c."FirstName",
+           pr."ProgramCode", sum((x.l)."Units"), sum((x.l)."Total") + sum(x."Fee"), sum(x."Fee"), sum((x.l)."Total")
+    FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x
+    JOIN "tblProvider" p ON p."ProviderID" = (x.l)."ProviderID"
+    JOIN "tblChild" c ON c."ChildID" = (x.l)."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
+    GROUP BY 1, date_trunc('month', (x.l)."LedgerDate"), p."ProviderID", p."ProviderName", x."MethodOfPayment", x."Technician", f."FamilyID",
+             f."PrimaryLastName", f."PrimaryFirstName", x."SpecialistID", c."ChildID", c."LastName", c."FirstName", pr."ProgramCode"
+    ORDER BY date_trunc('month', (x.l)."LedgerDate"), p."ProviderName", 7, 10
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentStatement"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "MailAddress1" text, "MailAgencyCSZ" text, "AgencyPhone" text, "ProviderID" integer, "ProviderName" text,
+               "PayeeName" text, "Address1" text, "City" text, "State" text, "ZipCode" text, "ProviderTypeAndID" text, "ProviderAPID" text,
+               "VoucherMonthYear" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text, "Total" numeric,
+               "FamilyTotal" numeric, "FamilyFees" numeric, "Subtotal" numeric, "Fees" numeric, "GrandTotal" numeric,
+               "GrandTotal_ChildCount" bigint, "GrandTotal_FamilyCount" bigint, "GrandTotal_ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT (x.l)."ProviderID" prov, (x.l)."FamilyID" fam, (x.l)."ChildID" kid, date_trunc('month', (x.l)."LedgerDate") m,
+                      sum((x.l)."Total") t, sum(x."Fee") fee
+               FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x GROUP BY 1, 2, 3, 4)
+    SELECT a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", p."ProviderID", p."ProviderName",
+           coalesce(p."PayeeName", p."ProviderName"), p."Address1", p."City", p."State", p."ZipCode", concat_ws(' - ', pt."ProviderType", p."ProviderID"::text),
+           p."ProviderAPID", to_char(v.m, 'FMMonth YYYY'), f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID",
+           c."LastName" || ', ' || c."FirstName", v.t, sum(v.t) OVER (PARTITION BY v.prov, v.m, v.fam), sum(v.fee) OVER (PARTITION BY v.prov, v.m, v.fam),
+           sum(v.t + v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.t) OVER (PARTITION BY v.prov, v.m),
+           (SELECT count(DISTINCT y.kid) FROM v y WHERE y.prov = v.prov AND y.m = v.m), (SELECT count(DISTINCT y.fam) FROM v y WHERE y.prov = v.prov AND y.m = v.m),
+           (SELECT count(DISTINCT y.prov) FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
+    JOIN "tblFamily" f ON f."FamilyID" = v.fam JOIN "tblChild" c ON c."ChildID" = v.kid
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY p."ProviderName", v.m, 16, 18
+$$;
+
+-- Monthly amount paid: by technician and voucher month, the families, children, costs, fees and payments of each care
+-- category; Expected the schedules in force in the month, Received those paid, Late those paid after the month
+-- that follows the month of care.
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_MonthlyAmountPaid"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "AgencyPhone" text, "AgencyFax" text, "AgencyWebsite" text, "MailAddress1" text, "MailAgencyCSZ" text,
+               "VoucherMonthYear" text, "Technician" text, "SpecialistID" integer, "ProgramCode" text, "MethodOfPayment" text,
+               "Expected" bigint, "Received" bigint, "Late" bigint, "CenterBasedFamilyCount" bigint, "CenterBasedChildCount" bigint,
+               "CenterBasedSubTotal" numeric, "CenterBasedFee" numeric, "CenterBasedTotal" numeric, "FamilyCareFamilyCount" bigint,
+               "FamilyCareChildCount" bigint, "FamilyCareSubTotal" numeric, "FamilyCareFee" numeric, "FamilyCareTotal" numeric,
+               "ExemptFamilyCount" bigint, "ExemptChildCount" bigint, "ExemptSubTotal" numeric, "ExemptFee" numeric, "ExemptTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT x.*, date_trunc('month', (x.l)."LedgerDate") m FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", a."Phone", a."FaxNumber", a."Website", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
+           to_char(v.m, 'FMMonth YYYY'), v."Technician", min(v."SpecialistID"), min(pr."ProgramCode"), min(v."MethodOfPayment"),
+           (SELECT count(*) FROM "tblSchedule" sc WHERE sc."StartDate" < v.m AND coalesce(sc."StopDate", 'infinity') >= v.m - interval '1 month'
+              AND sc."ScheduleID" IN (SELECT (y.l)."ScheduleID" FROM v y)),
+           count(DISTINCT (v.l)."ScheduleID"),
+           count(DISTINCT (v.l)."ScheduleID") FILTER (WHERE (v.l)."LedgerDate" >= date_trunc('month', (v.l)."StartDate") + interval '2 months'),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'CenterBased'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'CenterBased'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'CenterBased'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'CenterBased'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'CenterBased'), 0),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'FamilyCare'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'FamilyCare'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'FamilyCare'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'FamilyCare'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'FamilyCare'), 0),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'Exempt'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'Exempt'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'Exempt'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'Exempt'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'Exempt'), 0)
+    FROM v LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (v.l)."ProgramID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", a."Phone", a."FaxNumber", a."Website", a."Address1", a."City", a."State", a."ZipCode", v.m, v."Technician"
+    ORDER BY v.m, v."Technician"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_MonthlyProgramSummary"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("VoucherMonthYear" text, "Technician" text, "ProgramID" integer, "ProgramName" text, "ChildCount" bigint, "FamilyCount" bigint,
+               "Subtotal" numeric, "Fees" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(date_trunc('month', (x.l)."LedgerDate"), 'FMMonth YYYY'), x."Technician", pr."ProgramID", pr."ProgramName",
+           count(DISTINCT (x.l)."ChildID"), count(DISTINCT (x.l)."FamilyID"), sum((x.l)."Total" + x."Fee"), sum(x."Fee"), sum((x.l)."Total")
+    FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x
+    JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
+    GROUP BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramID", pr."ProgramName"
+    ORDER BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramName"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCareInvoice"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "AgencyPhone" text, "MailAddress1" text, "MailAgencyCSZ" text, "VoucherMonthYear" text, "Technician" text,
+               "ProviderID" integer, "ProviderName" text, "PayeeName" text, "TaxID" text, "ProviderAPID" text, "ProviderTypeAndID" text,
+               "PaymentMethod" text, "PaymentSource" text, "ChildCount" bigint, "Subtotal" numeric, "Fees" numeric, "Total" numeric, "ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT x.*, date_trunc('month', (x.l)."LedgerDate") m FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", a."Phone", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", to_char(v.m, 'FMMonth YYYY'), v."Technician",
+           p."ProviderID", p."ProviderName", coalesce(p."PayeeName", p."ProviderName"), p."TaxID", p."ProviderAPID",
+           concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"),
+           (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM v y JOIN "tblProgram" pr ON pr."ProgramID" = (y.l)."ProgramID"
+            WHERE (y.l)."ProviderID" = p."ProviderID" AND y.m = v.m),
+           count(DISTINCT (v.l)."ChildID"), sum((v.l)."Total" + v."Fee"), sum(v."Fee"), sum((v.l)."Total"), (SELECT count(DISTINCT (y.l)."ProviderID") FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = (v.l)."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", a."Phone", a."Address1", a."City", a."State", a."ZipCode", v.m, v."Technician", p."ProviderID", p."ProviderName",
+             p."PayeeName", p."TaxID", p."ProviderAPID", pt."ProviderType"
+    ORDER BY v.m, p."ProviderName"
+$$;
