@@ -106,8 +106,8 @@ Public Class ReportsDTests
 
     <Fact>
     Public Sub J203_ProjectionSummary_ActualAndRemaining()
-        ' Paid 1234.56 + 550 since July; April to June remain at the schedule's full-time rate of 50 a month.
-        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|150.0000|0")
+        ' Paid 1234.56 + 550 since July, 300 queued; April to June remain at the schedule's full-time rate of 50 a month.
+        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|300.0000|150.0000")
     End Sub
 
     <Fact>
