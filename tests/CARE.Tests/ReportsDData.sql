@@ -1,6 +1,7 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and a non-operational day of the provider, its GAIN number, the family's case number, the child's GEARS ID,
--- the payment's export date, a family fee of 50 for March, a queued payment for March (control number Q__T__, which voucher 7002 pays already), the income record's wages of 2400 in two calculation lines (1,500 and 900), a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
+-- the payment's export date, the primary parent's employer (Acme __T__, Mondays 9 to 5) and need status, the child's
+-- schedule on Mondays, a family fee of 50 for March, a queued payment for March (control number Q__T__, which voucher 7002 pays already), the income record's wages of 2400 in two calculation lines (1,500 and 900), a pending application (status PD__T__) received 2026-01-05 and completed 2026-01-25, two polio doses, a food program eligibility (family of 3 under 50,000), an RMR alert, a direct deposit notification of two lines, and a second payment whose amount is 10% over its rate × units.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -77,4 +78,23 @@ BEGIN
     SELECT (SELECT max("LedgerID") + 1 FROM "tblARLedger"), '2026-03-01', 1, 9500, '2026-03-01', l."FamilyID", l."ChildID", l."ProgramID", prov,
            '2026-03-01', '2026-03-31', 50, (SELECT "TransactionTypeID" FROM "tlkpTransactionType" WHERE "TransactionType" = 'Fee __T__'), 'Fee March __T__', 1, false
     FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailDayID", "ScheduleDetailID", "DayID")
+    SELECT (SELECT coalesce(max("ScheduleDetailDayID"), 0) + 1 FROM "tlnkScheduleDetailDay"), sd."ScheduleDetailID", 2
+    FROM "tblScheduleDetail" sd JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID" WHERE sc."ChildID" = kid;
+    INSERT INTO "tlkpNeedStatus" ("NeedStatusID", "NeedStatus", "NeedStatusCode", "Inactive")
+    VALUES ((SELECT coalesce(max("NeedStatusID"), 0) + 1 FROM "tlkpNeedStatus"), 'Working __T__', 'W', false);
+    INSERT INTO "tlnkFamilyNeedStatus" ("FamilyNeedStatusID", "FamilyID", "NeedStatusID", "StartDate")
+    VALUES ((SELECT coalesce(max("FamilyNeedStatusID"), 0) + 1 FROM "tlnkFamilyNeedStatus"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
+            (SELECT max("NeedStatusID") FROM "tlkpNeedStatus"), '2026-01-01');
+    INSERT INTO "tblFamilyEmployment" ("FamilyEmploymentID", "FamilyID", "ParentTypeID", "CompanyName", "Address1", "City", "State", "ZipCode", "StartDate")
+    VALUES ((SELECT coalesce(max("FamilyEmploymentID"), 0) + 1 FROM "tblFamilyEmployment"), (SELECT "FamilyID" FROM "tblChild" WHERE "ChildID" = kid),
+            1, 'Acme __T__', '9 Work Rd', 'Town__T__', 'CA', '95002', '2025-01-01');
+    INSERT INTO "tblFamilyEmploymentSchedule" ("FamilyEmploymentScheduleID", "FamilyEmploymentID", "EffectiveDate", "WeeklyHours")
+    VALUES ((SELECT coalesce(max("FamilyEmploymentScheduleID"), 0) + 1 FROM "tblFamilyEmploymentSchedule"), (SELECT max("FamilyEmploymentID") FROM "tblFamilyEmployment"), '2025-01-01', 8);
+    INSERT INTO "tblFamilyEmploymentScheduleDetail" ("FamilyEmploymentScheduleDetailID", "FamilyEmploymentScheduleID", "Variable", "StartTime", "StopTime", "Hours")
+    VALUES ((SELECT coalesce(max("FamilyEmploymentScheduleDetailID"), 0) + 1 FROM "tblFamilyEmploymentScheduleDetail"),
+            (SELECT max("FamilyEmploymentScheduleID") FROM "tblFamilyEmploymentSchedule"), false, '1900-01-01 09:00', '1900-01-01 17:00', 8);
+    INSERT INTO "tblFamilyEmploymentScheduleDetailDay" ("FamilyEmploymentScheduleDetailDayID", "FamilyEmploymentScheduleDetailID", "DayID")
+    VALUES ((SELECT coalesce(max("FamilyEmploymentScheduleDetailDayID"), 0) + 1 FROM "tblFamilyEmploymentScheduleDetailDay"),
+            (SELECT max("FamilyEmploymentScheduleDetailID") FROM "tblFamilyEmploymentScheduleDetail"), 2);
 END $$;

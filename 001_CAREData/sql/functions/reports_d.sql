@@ -1264,3 +1264,135 @@ LANGUAGE sql STABLE AS $$
              p."PayeeName", p."TaxID", p."ProviderAPID", pt."ProviderType"
     ORDER BY v.m, p."ProviderName"
 $$;
+
+-- Nine data elements (eligibility) of a family on a date: the family, its size and monthly income (its last income
+-- record on the date); and, for its sub-reports, the children's birthdays, the schedules in force (hours a weekday,
+-- regular and vacation; rates; providers), its need statuses and the parents' employers and schools (ParentTypeID 1
+-- the primary parent, else the secondary) with their working hours.
+CREATE OR REPLACE FUNCTION "srptNineDataElements"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("PrimaryParent" text, "SecondaryParent" text, "PrimaryHomePhone" text, "SecondaryHomePhone" text, "PrimaryCellPhone" text,
+               "SecondaryCellPhone" text, "Address" text, "City" text, "State" text, "ZipCode" text, "FamilySize" integer, "FamilyIncome" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           f."PrimaryHomePhone", f."SecondaryHomePhone", f."PrimaryCellPhone", f."SecondaryCellPhone", concat_ws(' ', f."Address1", f."Address2"),
+           f."City", f."State", f."ZipCode", h."Size"::int, h."IncomeTotal"
+    FROM "tblFamily" f
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Birthday"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp) LANGUAGE sql STABLE AS $$
+    SELECT c."FirstName" || ' ' || c."LastName", c."BirthDate" FROM "tblChild" c
+    WHERE c."FamilyID" = "criFamilyID" AND (c."TermDate" IS NULL OR c."TermDate" >= coalesce("criEffectiveDate", now()))
+    ORDER BY c."BirthDate"
+$$;
+
+-- The family's schedule lines in force on the date.
+CREATE OR REPLACE FUNCTION "rptdFamilyScheduleLines"(fam double precision, d timestamp)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ScheduleDetailID" integer, "Hours" numeric, "FullTimeRate" numeric,
+               "PartTimeRate" numeric, "PaymentType" text, "PaymentTypeCode" text, "RateType" text, "Variable" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."FirstName" || ' ' || c."LastName", sc."ProviderID", sd."ScheduleDetailID", sd."Hours", sd."FullTimeRate", sd."PartTimeRate",
+           pt."PaymentType", pt."PaymentTypeCode", rt."RateType", sd."Variable"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = sc."ScheduleID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
+    WHERE c."FamilyID" = fam AND sc."StartDate" <= coalesce(d, now()) AND coalesce(sc."StopDate", 'infinity') >= coalesce(d, now())
+$$;
+
+-- The hours of a schedule line on a weekday (DayID 1 Sunday to 7 Saturday).
+CREATE OR REPLACE FUNCTION "rptdDayHours"(detail integer, hours numeric, day integer) RETURNS numeric LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" x WHERE x."ScheduleDetailID" = detail AND x."DayID" = day) THEN hours ELSE 0 END
+$$;
+
+-- Each child's scheduled hours a weekday, regular (payment type 01) and vacation (02).
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric,
+               "rFriHours" numeric, "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric,
+               "vThuHours" numeric, "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildName",
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 1)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 2)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 3)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 4)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 5)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 6)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 7)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 1)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 2)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 3)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 4)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 5)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 6)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 7)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0)
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x
+    GROUP BY x."ChildID", x."ChildName"
+    ORDER BY x."ChildName"
+$$;
+
+-- The family's need statuses in force on the date, marked by kind (working, education/training, other).
+CREATE OR REPLACE FUNCTION "srptNineDataElements_NeedStatus"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Working" boolean, "EducationTraining" boolean, "Other" boolean) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(bool_or(n."NeedStatus" ILIKE '%work%' OR n."NeedStatus" ILIKE '%employ%'), false),
+           coalesce(bool_or(n."NeedStatus" ILIKE '%educat%' OR n."NeedStatus" ILIKE '%train%' OR n."NeedStatus" ILIKE '%school%'), false),
+           coalesce(bool_or(NOT (n."NeedStatus" ~* 'work|employ|educat|train|school')), false)
+    FROM "tlnkFamilyNeedStatus" s JOIN "tlkpNeedStatus" n ON n."NeedStatusID" = s."NeedStatusID"
+    WHERE s."FamilyID" = "criFamilyID" AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now())
+      AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Provider"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderPhone" text, "ProviderCellPhone" text, "ProviderAddress" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderName", p."Phone", p."CellPhone", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Rates"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "ProviderName" text, "PaymentType" text, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildName", p."ProviderName", x."PaymentType", x."RateType", x."FullTimeRate", x."PartTimeRate"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1, 2
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT e."CompanyName", concat_ws(' ', e."Address1", e."Address2"), e."City", e."State", e."ZipCode" FROM "tblFamilyEmployment" e
+    WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+      AND coalesce(e."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(e."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+    UNION ALL
+    SELECT s."SchoolName", concat_ws(' ', s."Address1", s."Address2"), s."City", s."State", s."ZipCode" FROM "tblFamilySchool" s
+    WHERE s."FamilyID" = "criFamilyID" AND (s."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+      AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+$$;
+
+-- The parent's working hours: each line of each employment's last schedule on the date, with its days.
+CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Variable" boolean, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean,
+               "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT d."StartTime", d."StopTime", d."Variable",
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 1),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 2),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 3),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 4),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 5),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 6),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 7)
+    FROM "tblFamilyEmployment" e
+    JOIN LATERAL (SELECT * FROM "tblFamilyEmploymentSchedule" s WHERE s."FamilyEmploymentID" = e."FamilyEmploymentID"
+                  AND s."EffectiveDate" <= coalesce("criEffectiveDate", now()) ORDER BY s."EffectiveDate" DESC LIMIT 1) s ON true
+    JOIN "tblFamilyEmploymentScheduleDetail" d ON d."FamilyEmploymentScheduleID" = s."FamilyEmploymentScheduleID"
+    WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+    ORDER BY d."StartTime"
+$$;
