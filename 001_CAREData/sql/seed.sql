@@ -499,8 +499,9 @@ INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
--- reports-d: the system options that the pre-voucher and nine data elements reports read without a default (the
--- standard formats; the pre-voucher error check off).
+-- reports-d: the system options that the pre-voucher, nine data elements and 9600 reports read without a default
+-- (the standard formats; switches off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
-    SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1')) v(n, v)
+    SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
+        ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);

@@ -66,7 +66,9 @@ Public Class ReportsDTests
     <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
     <InlineData("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch", "Kid{T}|Free {T}|X|A|27")>
     <InlineData("/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026", "Pat Fam{T}|Kim Kid{T}|8.0000|[X]  Working|2400.0000|Acme {T}|9:00:00 AM|5:00:00 PM|Provider {T}|50.0000")>
-    Public Sub J181_J184_J185_J186_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/MELRATIA9600Report/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "CASE{T}|Pat Fam{T}|$2,400.00|Acme {T}|8.0000|Provider {T}")>
+    <InlineData("/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "Pat Fam{T}|Acme {T}|8.0000|Provider {T}")>
+    Public Sub J181_J184_J185_J186_J188_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 

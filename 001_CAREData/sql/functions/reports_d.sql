@@ -1396,3 +1396,193 @@ LANGUAGE sql STABLE AS $$
     WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
     ORDER BY d."StartTime"
 $$;
+
+-- The 9600 application of a family on the effective date (its saved report's signatures when a report ID is given):
+-- the family, its last income record (income, size, fees, fee type), the agency, the parents' relationships and the
+-- application type. PrintBlank prints the basic information only (no income).
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "CaseNumber" text, "AgencyName" text, "AgencyPhone" text, "AgencyExtension" text, "FIPSCountyCode" text,
+               "State" text, "InitialServiceDate" timestamp, "SingleParent" boolean, "PrimaryParent" text, "SecondaryParent" text,
+               "RelationshipCode" text, "SecondaryRelationshipCode" text, "PrimaryHomePhone" text, "PrimaryOtherPhone" text,
+               "SecondaryHomePhone" text, "SecondaryOtherPhone" text, "Address" text, "City" text, "ZipCode" text, "ActiveInUSMilitary" boolean,
+               "ActiveInNationalGuard" boolean, "FamilyIncome" numeric, "FamilySize" integer, "FTFee" numeric, "PTFee" numeric, "RateTypeCode" text,
+               "FamilyFeeType" integer, "FTFamilyFeeProjectionMonths" integer, "PTFamilyFeeProjectionMonths" integer, "CashAidTermDate" timestamp,
+               "Stage1Date" timestamp, "Stage2Date" timestamp, "Stage3Date" timestamp, "Activity" boolean, "Diversion" boolean, "TermDate" timestamp,
+               "ApplicationType" integer, "SectionVIIEligibilityAccepted" boolean, "SectionVIIEligibilityDenied" boolean, "SignatureDate" timestamp,
+               "FamilyASignatureDate" timestamp, "FamilyBSignatureDate" timestamp, "ParentInitial" text, "Image" text, "FamilyImage" text,
+               "FamilyBImage" text, "FRPMSite" boolean, "ShowIncome" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."CaseNumber", a."AgencyName", a."Phone", a."Extension", a."FIPSCode", a."State", f."FirstServedDate", f."SingleParent",
+           f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           r1."RelationshipCode", r2."RelationshipCode", f."PrimaryHomePhone", coalesce(f."PrimaryCellPhone", f."PrimaryWorkPhone"),
+           f."SecondaryHomePhone", coalesce(f."SecondaryCellPhone", f."SecondaryWorkPhone"),
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress1" ELSE f."Address1" END,
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailCity" ELSE f."City" END,
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END,
+           f."PrimaryActiveUSMilitan", f."PrimaryActiveNationalGuard",
+           CASE WHEN "criPrintBlank" THEN NULL ELSE h."IncomeTotal" END, h."Size"::int, fee."FTFee", fee."PTFee", fee."RateTypeCode",
+           h."FamilyFeeType"::int, NULL::int, NULL::int, f."CashAidTermDate", f."Stage1Date", f."Stage2Date", f."Stage3Date",
+           coalesce(f."ActivityP", false), coalesce(f."DiversionP", false), f."TermDate", "criApplicationType"::int,
+           "criSectionVIIEligibilityStatus" = 1, "criSectionVIIEligibilityStatus" = 2, coalesce(r."EntryDate", "criEffectiveDate"),
+           im."ParentASignatureDate", im."ParentBSignatureDate", im."ParentInitials", im."Image", im."FamilyImage", im."ParentBSignature",
+           EXISTS (SELECT 1 FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+                   WHERE c."FamilyID" = f."FamilyID" AND p."FRPMSite"), CASE WHEN "criPrintBlank" THEN 0 ELSE 1 END
+    FROM "tblFamily" f
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpRelationship" r1 ON r1."RelationshipID" = f."PrimaryRelationshipID"
+    LEFT JOIN "tlkpRelationship" r2 ON r2."RelationshipID" = f."SecondaryRelationshipID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee", t."RateTypeCode" FROM "tsysFamilyFee" x LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = x."RateTypeID"
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0) AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+    LEFT JOIN "tbl9600Report" r ON r."9600ReportID" = "cri9600ReportID"
+    LEFT JOIN LATERAL (SELECT * FROM "tbl9600ReportImage" i WHERE i."9600ReportID" = r."9600ReportID" ORDER BY i."9600ReportImageID" DESC LIMIT 1) im ON true
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+-- The children of the 9600: each child scheduled on the date with its schedule hours a weekday (regular, and
+-- vacation: payment type 02; the week's totals as text, empty when none), provider, program, language, ethnicity
+-- (Y or N flags) and sex.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criExcludePrivateScheduleHours" boolean DEFAULT false)
+RETURNS TABLE ("FirstName" text, "MiddleName" text, "LastName" text, "BirthDate" timestamp, "Male" boolean, "Female" boolean, "Ethnicity" text,
+               "Indian" text, "Asian" text, "Black" text, "Hawaiian" text, "Caucasian" text, "NativeLanguageCode" text, "LimitedEnglish" boolean,
+               "SpecialNeedCode" text, "ProviderName" text, "ProviderTypeCode" text, "ProgramCode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT c."FirstName", c."MiddleName", c."LastName", c."BirthDate", upper(g."GenderCode") = 'M', upper(g."GenderCode") = 'F', e."Ethnicity",
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%indian%' THEN 'Y' ELSE 'N' END, CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%asian%' THEN 'Y' ELSE 'N' END,
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%black%' THEN 'Y' ELSE 'N' END, CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%hawaiian%' THEN 'Y' ELSE 'N' END,
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%white%' OR e."Ethnicity" ILIKE '%caucasian%' THEN 'Y' ELSE 'N' END, nl."NativeLanguageCode",
+           coalesce(nl."NativeLanguageCode", 'EN') <> 'EN', NULL::text, p."ProviderName", pt."ProviderTypeCode",
+           (SELECT pr."ProgramCode" FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProgram" pr ON pr."ProgramID" =
+              (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd WHERE sd."ScheduleDetailID" = x."ScheduleDetailID") WHERE x."ChildID" = c."ChildID" LIMIT 1),
+           coalesce(nullif(h."rSunHours" + h."rMonHours" + h."rTueHours" + h."rWedHours" + h."rThuHours" + h."rFriHours" + h."rSatHours", 0)::text, ''),
+           coalesce(nullif(h."vSunHours" + h."vMonHours" + h."vTueHours" + h."vWedHours" + h."vThuHours" + h."vFriHours" + h."vSatHours", 0)::text, ''),
+           h."rSunHours", h."rMonHours", h."rTueHours", h."rWedHours", h."rThuHours", h."rFriHours", h."rSatHours",
+           h."vSunHours", h."vMonHours", h."vTueHours", h."vWedHours", h."vThuHours", h."vFriHours", h."vSatHours"
+    FROM "tblChild" c
+    JOIN "tblSchedule" sc ON sc."ChildID" = c."ChildID" AND sc."StartDate" <= coalesce("criEffectiveDate", now())
+         AND coalesce(sc."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = c."NativeLanguageID"
+    LEFT JOIN "srptNineDataElements_Child"("criFamilyID", "criEffectiveDate") h ON h."ChildName" = c."FirstName" || ' ' || c."LastName"
+    WHERE c."FamilyID" = "criFamilyID"
+    ORDER BY c."BirthDate"
+$$;
+
+-- The 9600's eligibility (the family's eligibilities in force, by code), income sources (by code: SP, EM, CS, CA, OC,
+-- OT, HV, FS) and need statuses (by code), each a flag; none when only the basic information is printed.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_Eligibility"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("CPS" boolean, "IE" boolean, "HL" boolean, "SH" boolean, "CAR" boolean, "FRPM" boolean) LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'CPS'), bool_or(x.c = 'IE'), bool_or(x.c = 'HL'), bool_or(x.c = 'SH'), bool_or(x.c = 'CAR'), bool_or(x.c = 'FRPM')
+    FROM (SELECT upper(e."EligibilityCode") c FROM "tlnkFamilyEligibility" l JOIN "tlkpEligibility" e ON e."EligibilityID" = l."EligibilityID"
+          WHERE l."FamilyID" = "criFamilyID" AND coalesce(l."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(l."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_IncomeSource"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("SP" boolean, "EM" boolean, "CS" boolean, "CA" boolean, "OC" boolean, "OT" boolean, "HV" boolean, "FS" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'SP'), bool_or(x.c = 'EM'), bool_or(x.c = 'CS'), bool_or(x.c = 'CA'), bool_or(x.c = 'OC'), bool_or(x.c = 'OT'),
+           bool_or(x.c = 'HV'), bool_or(x.c = 'FS')
+    FROM (SELECT upper(s."IncomeSourceCode") c FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+          WHERE i."IncomeFeeID" = (SELECT h."IncomeFeeID" FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                                   ORDER BY h."EffectiveDate" DESC LIMIT 1)) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_NeedStatus"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("CPS" boolean, "PCI" boolean, "W" boolean, "ET" boolean, "SPH" boolean, "SE" boolean, "H" boolean, "CSPPNoNeed" boolean,
+               "CSPPFRPM" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'CPS'), bool_or(x.c = 'PCI'), bool_or(x.c = 'W'), bool_or(x.c = 'ET'), bool_or(x.c = 'SPH'), bool_or(x.c = 'SE'),
+           bool_or(x.c = 'H'), bool_or(x.c = 'CSPPNONEED'), bool_or(x.c = 'CSPPFRPM')
+    FROM (SELECT upper(n."NeedStatusCode") c FROM "tlnkFamilyNeedStatus" s JOIN "tlkpNeedStatus" n ON n."NeedStatusID" = s."NeedStatusID"
+          WHERE s."FamilyID" = "criFamilyID" AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+-- The parent's employers and schools (ParentTypeID 1 the primary parent, else the secondary) and their hours.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Notes" text, "Address" text, "City" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT x."Name", NULL::text, x."Address", x."City", x."ZipCode" FROM "srptNineDataElements_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT x."StartDate", x."StopDate", x."Sunday", x."Monday", x."Tuesday", x."Wednesday", x."Thursday", x."Friday", x."Saturday"
+    FROM "srptNineDataElements_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
+$$;
+
+-- The family fee schedule that applies to a family on a date (the 9600 prints it), as the income screen finds it.
+CREATE OR REPLACE FUNCTION "GetFamilyFeeSchedule"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyFeeSchedule" integer) LANGUAGE sql STABLE AS $$
+    SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"("criFamilyID", "criEffectiveDate") g
+$$;
+
+-- The essential worker application prints the 9600's family, children and employment sections.
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "AgencyName" text, "AgencyPhone" text, "AgencyExtension" text, "FIPSCountyCode" text, "State" text,
+               "InitialServiceDate" timestamp, "SingleParent" boolean, "PrimaryParent" text, "SecondaryParent" text, "RelationshipCode" text,
+               "SecondaryRelationshipCode" text, "PrimaryHomePhone" text, "PrimaryOtherPhone" text, "SecondaryHomePhone" text,
+               "SecondaryOtherPhone" text, "Address" text, "City" text, "ZipCode" text, "FamilySize" integer, "TermDate" timestamp,
+               "ApplicationType" integer, "SectionVIIEligibilityAccepted" boolean, "SectionVIIEligibilityDenied" boolean, "ShowIncome" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT m."FamilyID", m."AgencyName", m."AgencyPhone", m."AgencyExtension", m."FIPSCountyCode", m."State", m."InitialServiceDate", m."SingleParent",
+           m."PrimaryParent", m."SecondaryParent", m."RelationshipCode", m."SecondaryRelationshipCode", m."PrimaryHomePhone", m."PrimaryOtherPhone",
+           m."SecondaryHomePhone", m."SecondaryOtherPhone", m."Address", m."City", m."ZipCode", m."FamilySize", m."TermDate", m."ApplicationType",
+           m."SectionVIIEligibilityAccepted", m."SectionVIIEligibilityDenied", m."ShowIncome"
+    FROM "srptMELRATIA9600"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank") m
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criExcludePrivateScheduleHours" boolean DEFAULT false)
+RETURNS TABLE ("FirstName" text, "MiddleName" text, "LastName" text, "BirthDate" timestamp, "Male" boolean, "Female" boolean, "Ethnicity" text,
+               "Indian" text, "Asian" text, "Black" text, "Hawaiian" text, "Caucasian" text, "NativeLanguageCode" text, "LimitedEnglish" boolean,
+               "SpecialNeedCode" text, "ProviderName" text, "ProviderTypeCode" text, "ProgramCode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_Child"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criExcludePrivateScheduleHours")
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Notes" text, "Address" text, "City" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
+$$;

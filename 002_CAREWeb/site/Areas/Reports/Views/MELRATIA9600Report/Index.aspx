@@ -1,0 +1,8 @@
+<%@ Page Title="9600 Application" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>9600 Application</h2>
+    <% Dim fields = " FamilyID EffectiveDate ApplicationType=1:Initial|2:Recertification PrintAddress=1:Main|2:Mailing SectionVIIEligibilityStatus=0:None|1:Accepted|2:Denied PrintBasicInfoOnly? ExcludePrivateScheduleHours?" %>
+    <% Html.RenderPartial("ReportCriteria", "DisplayReport" & fields & " ReportID") %>
+    <h3>Essential worker application</h3>
+    <% Html.RenderPartial("ReportCriteria", "DisplayReport_EssentialWorker" & fields) %>
+</asp:Content>
