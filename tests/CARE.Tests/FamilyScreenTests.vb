@@ -94,6 +94,8 @@ Public Class FamilyScreenTests
     <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
     <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
     <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
+    <InlineData("Employment", "/CaseManagement/FamilyEmployment/", "CompanyName", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
+    <InlineData("School", "/CaseManagement/FamilySchool/", "Name", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
@@ -192,5 +194,57 @@ Public Class FamilyScreenTests
         Assert.Contains("Stop date must be on or after start date.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "02/01/2026", "StopDate", "01/01/2026"))
         Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
+    End Sub
+
+    ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>
+    <Fact>
+    Public Sub ReminderIsAddedChangedAndDeleted()
+        Dim id = AddFamily("Rem" & TestData.UniqueText())
+        Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
+        Assert.Contains("name=""SubmitFromAdd"" value=""True""", add)
+        Dim text = "Reminder " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", text, "ComplianceEntry", "false", "SelectTasks", ""}
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Create", fields.Concat({"SubmitFromAdd", "True"}).ToArray())
+        Dim reminderID = CInt(Sql("SELECT ""FamilyReminderID"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+
+        fields(5) = text & " changed"
+        Assert.Contains("The reminder was successfully updated!", Site.Post("/CaseManagement/Family/" & id & "/Reminders/Update/" & reminderID, fields.Concat({"SubmitFromAdd", "False"}).ToArray()))
+        Assert.Contains(text & " changed", Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Delete/" & reminderID)
+        Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+    End Sub
+
+    ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of
+    ''' family records (HF1 the family, HF2 its eligibilities) in the layout the import reads.</summary>
+    <Fact>
+    Public Sub CareRecordsExportListsTheFamily()
+        Dim lastName = "Exp" & TestData.UniqueText()
+        Dim id = AddFamily(lastName)
+        Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Export eligibility', 'EX') RETURNING ""EligibilityID"""))
+        Site.Post("/CaseManagement/Family/" & id & "/Eligibility/Create", "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Assert.Contains("name=""Export"" value=""true""", Site.GetPage("/CaseManagement/ImportExportCARERecords"))
+
+        Dim file = Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", "0", "ProgramGroupID", "0", "StartDate", "", "StopDate", "")
+        Dim family = file.Split({vbCrLf, vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("," & lastName.ToUpper() & ","))
+        Assert.StartsWith("HF1," & id & ",", family)
+        Assert.Equal(60, family.Split(","c).Length)
+        Assert.Contains("HF2," & id & "," & eligibility, file)
+    End Sub
+
+    ''' <summary>The case file's own tabs save their fields: CalWORKs dates, the family fee's payment plan date and the
+    ''' social worker (created on the first save).</summary>
+    <Fact>
+    Public Sub CaseFileTabsSaveTheirFields()
+        Dim id = AddFamily("Tab" & TestData.UniqueText())
+        Dim cw = Site.Post("/CaseManagement/Family/UpdateCalWorks/" & id, "OnAid", "true", "CashAidTermDate", "06/30/2026")
+        Assert.Contains("value=""6/30/2026""", cw)
+        Site.Post("/CaseManagement/Family/UpdateFamilyFee/" & id, "PaymentPlanDate", "04/01/2026")
+        Assert.Contains("value=""4/1/2026""", Site.GetPage("/CaseManagement/Family/FamilyFee/" & id))
+        Dim worker = "Worker " & TestData.UniqueText()
+        Site.Post("/CaseManagement/Family/UpdateSocialWorker/" & id, "Name", worker, "Phone", "555-123-4567", "DCFS", "false", "FosterCare", "false")
+        Dim page = Site.GetPage("/CaseManagement/Family/SocialWorker/" & id)
+        Assert.Contains("value=""" & worker & """", page)
+        Assert.Contains("value=""5551234567""", page)
     End Sub
 End Class

@@ -1,0 +1,658 @@
+-- CARE report procedures as PostgreSQL functions (report jobs J151–J180: family fees, family listings, fiscal
+-- transfers, fixed payments, food program, security group rights, hourly rates). Named and parametered as the report
+-- controllers call them. An ID criterion of 0 (or none) means every one; DataSource 2 reads the archived ledger, 1 the
+-- current one. SqlDbType.BigInt criteria arrive as doubles (FixDataType's CDbl), so those are double precision.
+
+-- Families on cash aid (TANF) with the programs of their children's schedules.
+CREATE OR REPLACE FUNCTION "srptFamilyTANF"("criDivisionID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "ProgramName" text, "ProgramCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", p."ProgramName", p."ProgramCode"
+    FROM "tblFamily" f
+    JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+    JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+    JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    WHERE f."OnAid" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+    ORDER BY 2, 3
+$$;
+
+-- Current schedule lines paid at an hourly rate type that carry a full-time rate.
+CREATE OR REPLACE FUNCTION "srptHourlyFTRates"("criDivisionID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ChildID" integer, "FamilyID" integer, "ScheduleID" integer,
+               "PaymentType" text, "RateType" text, "FullTimeRate" numeric, "ChildFirstName" text, "ChildLastName" text,
+               "PrimaryFirstName" text, "PrimaryLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ProviderID", pr."ProviderName", s."ChildID", c."FamilyID", s."ScheduleID", pt."PaymentType", rt."RateType", sd."FullTimeRate",
+           c."FirstName", c."LastName", f."PrimaryFirstName", f."PrimaryLastName"
+    FROM "tblScheduleDetail" sd
+    JOIN "tblSchedule" s ON s."ScheduleID" = sd."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    WHERE (rt."RateType" ILIKE '%hour%' OR rt."RateTypeCode" = 'H') AND coalesce(sd."FullTimeRate", 0) <> 0
+      AND coalesce(s."StopDate", 'infinity') >= current_date
+      AND ("criDivisionID" = 0 OR f."DivisionID" = "criDivisionID")
+    ORDER BY pr."ProviderName", s."ChildID"
+$$;
+
+-- Each group's rights on the objects (FieldName object, Field1..4 view/add/edit/delete), and with ShowUsers its users
+-- (FieldName name, Field1 ID, Field2 logon, Field3 division, Field4 division admin, InActive their status). Inactive
+-- 1 keeps the active users, 2 the inactive ones.
+CREATE OR REPLACE FUNCTION "srptGroupRights"("criGroupID" double precision DEFAULT 0, "criShowUsers" boolean DEFAULT false,
+    "criInactive" integer DEFAULT 0)
+RETURNS TABLE ("GroupID" integer, "GroupName" text, "TypeID" integer, "FieldName" text, "Field1" text, "Field2" text,
+               "Field3" text, "Field4" text, "InActive" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (
+        SELECT g."GroupID", g."GroupName", o."ObjectTypeID"::int, coalesce(o."ObjectAlias", o."ObjectName"),
+               CASE WHEN s."CanView" THEN 'Yes' ELSE 'No' END, CASE WHEN s."CanAdd" THEN 'Yes' ELSE 'No' END,
+               CASE WHEN s."CanEdit" THEN 'Yes' ELSE 'No' END, CASE WHEN s."CanDelete" THEN 'Yes' ELSE 'No' END, NULL::text
+        FROM "tlkpGroup" g JOIN "tlnkSecurity" s ON s."GroupID" = g."GroupID" JOIN "tlkpObject" o ON o."ObjectID" = s."ObjectID"
+        WHERE NOT coalesce("criShowUsers", false)
+        UNION ALL
+        SELECT g."GroupID", g."GroupName", 0, u."LastName" || ', ' || u."FirstName", u."UserID"::text, u."Logon",
+               d."Division", CASE WHEN u."DivisionAdmin" THEN 'Yes' ELSE 'No' END,
+               CASE WHEN u."Inactive" THEN 'Inactive' ELSE 'Active' END
+        FROM "tlkpGroup" g JOIN "tlkpUser" u ON u."GroupID" = g."GroupID" LEFT JOIN "tlkpDivision" d ON d."DivisionID" = u."DivisionID"
+        WHERE coalesce("criShowUsers", false)
+          AND (coalesce("criInactive", 0) = 0 OR coalesce(u."Inactive", false) = ("criInactive" = 2))) x
+    WHERE coalesce("criGroupID", 0) = 0 OR x."GroupID" = "criGroupID"
+    ORDER BY 2, 3, 4
+$$;
+
+-- Fixed payments in force in the month; Recurrence 1 is monthly, else once.
+CREATE OR REPLACE FUNCTION "srptFixedPaymentSummary"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ProviderAPID" text, "ChildID" integer, "ChildName" text,
+               "ProgramName" text, "Amount" numeric, "Recurrence" text)
+LANGUAGE sql STABLE AS $$
+    SELECT fp."ProviderID", pr."ProviderName", pr."ProviderAPID", fp."ChildID", c."LastName" || ', ' || c."FirstName",
+           p."ProgramName", fp."Amount", CASE WHEN fp."Recurrence" = 1 THEN 'Monthly' ELSE 'One time' END
+    FROM "tblFixedPayment" fp
+    JOIN "tblProvider" pr ON pr."ProviderID" = fp."ProviderID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = fp."ChildID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = fp."ProgramID"
+    WHERE fp."StartDate" <= coalesce("criStopDate", 'infinity') AND coalesce(fp."StopDate", 'infinity') >= coalesce("criStartDate", '-infinity')
+      AND ("criProgramID" = 0 OR fp."ProgramID" = "criProgramID")
+      AND ("criProgramGroupID" = 0 OR p."ProgramGroupID" = "criProgramGroupID"
+           OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = fp."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+    ORDER BY pr."ProviderName", 5
+$$;
+
+-- Provider payment lines of the current (1) or archived (2) ledger, with the family fees billed for the same child,
+-- program and service month.
+CREATE OR REPLACE FUNCTION "rptcVoucherLines"(src integer, div integer)
+RETURNS TABLE ("LedgerID" integer, "VoucherID" integer, "ChildID" integer, "FamilyID" integer, "ProviderID" integer,
+               "ProgramID" integer, "StartDate" timestamp, "Total" numeric, "ExportDate" timestamp, "TransferDate" timestamp,
+               "FamilyFee" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT l."LedgerID", l."VoucherID", l."ChildID", l."FamilyID", l."ProviderID", l."ProgramID", l."StartDate", l."Total",
+           l."ExportDate", l."TransferDate",
+           coalesce((SELECT sum(ar."Total") FROM "tblARLedger" ar WHERE ar."ChildID" = l."ChildID" AND ar."ProgramID" = l."ProgramID"
+                     AND NOT coalesce(ar."Void", false) AND date_trunc('month', ar."StartDate") = date_trunc('month', l."StartDate")), 0)
+    FROM (SELECT a."LedgerID", a."VoucherID", a."ChildID", a."FamilyID", a."ProviderID", a."ProgramID", a."StartDate", a."Total",
+                 a."ExportDate", a."TransferDate", a."Void" FROM "tblAPLedger" a WHERE coalesce(src, 1) <> 2
+          UNION ALL
+          SELECT a."LedgerID", a."VoucherID", a."ChildID", a."FamilyID", a."ProviderID", a."ProgramID", a."StartDate", a."Total",
+                 a."ExportDate", a."TransferDate", a."Void" FROM "tarcAPLedger" a WHERE coalesce(src, 1) = 2) l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    WHERE NOT coalesce(l."Void", false) AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+$$;
+
+-- Exported vouchers in the voucher and export date ranges, each line with its transfer (ExportTransferType 1 exported,
+-- 2 exported and transferred: the report's bit mask).
+CREATE OR REPLACE FUNCTION "srptFiscalVoucherExportAndTransfer"("criDivisionID" integer DEFAULT 0, "criDataSource" integer DEFAULT 1,
+    "criVoucherIDFrom" integer DEFAULT 0, "criVoucherIDTo" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("VoucherID" integer, "ExportDate" timestamp, "TransferDate" timestamp, "ExportTransferType" integer,
+               "ProgramID" integer, "ProgramName" text, "TransferProgramName" text, "ProviderID" integer, "ProviderName" text,
+               "ChildID" integer, "FamilyID" integer, "FirstName" text, "LastName" text, "VoucherAmount" numeric,
+               "FamilyFeeAmount" numeric, "VoucherTotal" numeric, "FamilyFeeTotal" numeric, "ServiceMonth" integer,
+               "ServiceYear" integer, "ReportMonth" text, "ReportMonthID" integer, "ReportYear" integer, "FiscalYear" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT v."VoucherID", v."ExportDate", v."TransferDate", CASE WHEN v."TransferDate" IS NULL THEN 1 ELSE 2 END,
+           v."ProgramID", p."ProgramName",
+           (SELECT p2."ProgramName" FROM "tblProgramTransfer" t JOIN "tblProgram" p2 ON p2."ProgramID" = t."ProgramIDNew"
+            WHERE t."ProgramIDOriginal" = v."ProgramID" AND v."TransferDate" IS NOT NULL ORDER BY t."ProgramTransferID" DESC LIMIT 1),
+           v."ProviderID", pr."ProviderName", v."ChildID", v."FamilyID", c."FirstName", c."LastName", v."Total", v."FamilyFee",
+           sum(v."Total") OVER (PARTITION BY v."VoucherID"), sum(v."FamilyFee") OVER (PARTITION BY v."VoucherID"),
+           extract(month FROM v."StartDate")::int, extract(year FROM v."StartDate")::int,
+           to_char(v."ExportDate", 'FMMonth'), extract(month FROM v."ExportDate")::int, extract(year FROM v."ExportDate")::int,
+           (extract(year FROM v."StartDate") + CASE WHEN extract(month FROM v."StartDate") >= 7 THEN 1 ELSE 0 END)::int
+    FROM "rptcVoucherLines"("criDataSource", "criDivisionID") v
+    JOIN "tblProvider" pr ON pr."ProviderID" = v."ProviderID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = v."ProgramID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = v."ChildID"
+    WHERE v."ExportDate" IS NOT NULL
+      AND v."ExportDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+      AND ("criVoucherIDFrom" = 0 OR v."VoucherID" >= "criVoucherIDFrom") AND ("criVoucherIDTo" = 0 OR v."VoucherID" <= "criVoucherIDTo")
+      AND ("criProgramID" = 0 OR v."ProgramID" = "criProgramID")
+    ORDER BY v."VoucherID", pr."ProviderName", c."LastName"
+$$;
+
+-- Transferred voucher amounts summed by export month and transfer month, from one program to another
+-- (tblProgramTransfer: the original program to the new one).
+CREATE OR REPLACE FUNCTION "srptFiscalTransferByExportMonthSummary"("criDivisionID" integer DEFAULT 0, "criDataSource" integer DEFAULT 1,
+    "criVoucherIDFrom" integer DEFAULT 0, "criVoucherIDTo" integer DEFAULT 0, "criTransferDateFrom" timestamp DEFAULT NULL,
+    "criTransferDateTo" timestamp DEFAULT NULL, "criProgramIDFrom" integer DEFAULT 0, "criProgramIDTo" integer DEFAULT 0)
+RETURNS TABLE ("ProgramNameFrom" text, "ProgramNameTo" text, "ExportMonth" text, "TransferMonthName" text, "TransferYear" integer,
+               "FiscalYear" integer, "VoucherAmount" numeric, "ParentFee" numeric, "TransferTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT pf."ProgramName", pt."ProgramName", to_char(v."ExportDate", 'FMMonth YYYY'), to_char(v."TransferDate", 'FMMonth'),
+           extract(year FROM v."TransferDate")::int,
+           (extract(year FROM v."StartDate") + CASE WHEN extract(month FROM v."StartDate") >= 7 THEN 1 ELSE 0 END)::int,
+           sum(v."Total"), sum(v."FamilyFee"), sum(v."Total" - v."FamilyFee")
+    FROM "rptcVoucherLines"("criDataSource", "criDivisionID") v
+    JOIN "tblProgramTransfer" t ON t."ProgramIDOriginal" = v."ProgramID"
+    JOIN "tblProgram" pf ON pf."ProgramID" = t."ProgramIDOriginal"
+    JOIN "tblProgram" pt ON pt."ProgramID" = t."ProgramIDNew"
+    WHERE v."TransferDate" IS NOT NULL
+      AND v."TransferDate"::date BETWEEN coalesce("criTransferDateFrom", '-infinity')::date AND coalesce("criTransferDateTo", 'infinity')::date
+      AND ("criVoucherIDFrom" = 0 OR v."VoucherID" >= "criVoucherIDFrom") AND ("criVoucherIDTo" = 0 OR v."VoucherID" <= "criVoucherIDTo")
+      AND ("criProgramIDFrom" = 0 OR t."ProgramIDOriginal" = "criProgramIDFrom") AND ("criProgramIDTo" = 0 OR t."ProgramIDNew" = "criProgramIDTo")
+    GROUP BY 1, 2, 3, 4, 5, 6, date_trunc('month', v."ExportDate"), date_trunc('month', v."TransferDate")
+    ORDER BY 6, date_trunc('month', v."ExportDate"), date_trunc('month', v."TransferDate")
+$$;
+
+-- The children scheduled in the provider's classrooms during the week, for the snack sign-in sheet. The semester is
+-- Fall from July, else Spring. AgencyOwnedCenter 1 keeps agency-owned centers only.
+CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortChild" integer DEFAULT 0)
+RETURNS TABLE ("ProviderName" text, "ClassroomID" integer, "ClassName" text, "ChildName" text, "ParentName" text,
+               "Semester" text, "SemesterYear" integer, "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT pr."ProviderName", s."ClassroomID", cl."ClassName", c."LastName" || ', ' || c."FirstName",
+           f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           CASE WHEN extract(month FROM "criStartDate") >= 7 THEN 'Fall' ELSE 'Spring' END, extract(year FROM "criStartDate")::int,
+           "criStartDate", "criStopDate"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+      AND ("criDivisionID" = 0 OR f."DivisionID" = "criDivisionID") AND ("criProviderID" = 0 OR s."ProviderID" = "criProviderID")
+      AND ("criClassroomID" = 0 OR s."ClassroomID" = "criClassroomID") AND ("criAgencyOwnedCenter" <> 1 OR pr."AgencyOwnedCenter")
+    ORDER BY 1, 3, 4
+$$;
+
+-- The NOA templates of the setup screen's list.
+CREATE OR REPLACE FUNCTION "sfrmSetupNOATemplate_lstNOATemplate"()
+RETURNS TABLE ("NOATemplateID" integer, "NOACategory" text, "TemplateType" text, "NOAText" text, "Spanish" text)
+LANGUAGE sql STABLE AS $$
+    SELECT t."NOATemplateID"::int, c."NOACategory", t."TemplateType", t."NOAText", CASE WHEN t."Spanish" THEN 'Yes' ELSE 'No' END
+    FROM "tlkpNOATemplate" t LEFT JOIN "tlkpNOACategory" c ON c."NOACategoryID" = t."NOACategoryID"
+    ORDER BY c."NOACategory", t."TemplateType", t."NOATemplateID"
+$$;
+
+-- Family fee lines (the A/R ledger's billed fees, voids left out) whose service starts in the range.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeSummary"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("SpecialistName" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text,
+               "ProviderName" text, "ProgramCode" text, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text,
+               "RateType" text, "Rate" numeric, "Units" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", l."ChildID", c."LastName" || ', ' || c."FirstName",
+           pr."ProviderName", p."ProgramCode", l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", l."Rate", l."Units", l."Total"
+    FROM "tblARLedger" l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    WHERE NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL
+      AND l."StartDate" <= coalesce("criStopDate", 'infinity') AND coalesce(l."StopDate", l."StartDate") >= coalesce("criStartDate", '-infinity')
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR l."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+      AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID") AND ("criUserID" IS NULL OR l."UserID" = "criUserID")
+      AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+    ORDER BY 1, 3, 5, l."StartDate"
+$$;
+
+-- Family fee invoice lines by the child's classroom (the schedule the line bills), under the criteria. Void 1 keeps
+-- the voided lines only, else they are left out; PreviouslyBilled 1 keeps lines invoiced after their service month,
+-- 0 those invoiced in it, 2 (or none) all. A line whose child, program and service month was also billed on another
+-- invoice is marked "*" (its duplicates are srptFamilyFeesByClassroom_Duplicates).
+CREATE OR REPLACE FUNCTION "rptcFamilyFeeLines"(div integer, fam integer, s timestamp, e timestamp, kid integer, pg integer,
+    prog integer, spec integer, prov integer, cls integer, inv1 integer, inv2 integer, b1 integer, b2 integer, tt integer,
+    void integer, is1 timestamp, is2 timestamp, prev integer)
+RETURNS TABLE ("LedgerID" integer, "InvoiceID" integer, "InvoiceDate" timestamp, "FamilyID" integer, "ParentName" text,
+               "ChildID" integer, "ChildName" text, "ProgramCode" text, "ProgramName" text, "ProviderName" text, "ClassName" text,
+               "TransactionType" text, "RateType" text, "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric,
+               "DuplicateMarker" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l."LedgerID", l."InvoiceID", l."InvoiceDate", l."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           l."ChildID", c."LastName" || ', ' || c."FirstName", p."ProgramCode", p."ProgramName", pr."ProviderName", cl."ClassName",
+           t."TransactionType", rt."RateType", l."Rate", l."Units", l."Total",
+           CASE WHEN EXISTS (SELECT 1 FROM "tblARLedger" d WHERE d."ChildID" = l."ChildID" AND d."ProgramID" = l."ProgramID"
+                             AND d."InvoiceID" <> l."InvoiceID" AND NOT coalesce(d."Void", false) AND d."PaymentMethodID" IS NULL
+                             AND date_trunc('month', d."StartDate") = date_trunc('month', l."StartDate")) THEN '*' ELSE '' END
+    FROM "tblARLedger" l
+    JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = l."ScheduleID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = coalesce(sc."ClassroomID",
+        (SELECT s2."ClassroomID" FROM "tblSchedule" s2 WHERE s2."ChildID" = l."ChildID" AND s2."ProviderID" = l."ProviderID"
+         AND s2."StartDate" <= l."StartDate" ORDER BY s2."StartDate" DESC LIMIT 1))
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    WHERE l."PaymentMethodID" IS NULL AND coalesce(l."Void", false) = (coalesce(void, 0) = 1)
+      AND l."StartDate" <= coalesce(e, 'infinity') AND coalesce(l."StopDate", l."StartDate") >= coalesce(s, '-infinity')
+      AND coalesce(l."InvoiceDate", l."LedgerDate")::date BETWEEN coalesce(is1, '-infinity')::date AND coalesce(is2, 'infinity')::date
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(fam, 0) = 0 OR l."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR l."ChildID" = kid) AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog)
+      AND (coalesce(pg, 0) = 0 OR p."ProgramGroupID" = pg) AND (coalesce(prov, 0) = 0 OR l."ProviderID" = prov)
+      AND (coalesce(cls, 0) = 0 OR cl."ClassroomID" = cls) AND (coalesce(tt, 0) = 0 OR l."TransactionTypeID" = tt)
+      AND (coalesce(inv1, 0) = 0 OR l."InvoiceID" >= inv1) AND (coalesce(inv2, 0) = 0 OR l."InvoiceID" <= inv2)
+      AND (coalesce(b1, 0) = 0 OR l."BatchID" >= b1) AND (coalesce(b2, 0) = 0 OR l."BatchID" <= b2)
+      AND (coalesce(prev, 2) NOT IN (0, 1) OR (date_trunc('month', l."InvoiceDate") > date_trunc('month', l."StartDate")) = (prev = 1))
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
+$$;
+
+CREATE OR REPLACE FUNCTION "srptFamilyFeesByClassroom"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criInvoiceIDStart" integer DEFAULT 0, "criInvoiceIDStop" integer DEFAULT 0, "criBatchIDStart" integer DEFAULT 0,
+    "criBatchIDStop" integer DEFAULT 0, "criTransactionTypeID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criInvoiceStartDate" timestamp DEFAULT NULL, "criInvoiceStopDate" timestamp DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ClassName" text, "ProgramName" text, "InvoiceID" integer, "InvoiceDate" timestamp,
+               "FamilyID" integer, "ParentName" text, "ChildID" integer, "ChildName" text, "TransactionType" text,
+               "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric, "DuplicateMarker" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProviderName", x."ClassName", x."ProgramName", x."InvoiceID", x."InvoiceDate", x."FamilyID", x."ParentName", x."ChildID",
+           x."ChildName", x."TransactionType", x."TransactionRate", x."TotalUnits", x."Total", x."DuplicateMarker"
+    FROM "rptcFamilyFeeLines"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramGroupID",
+        "criProgramID", "criSpecialistID", "criProviderID", "criClassroomID", "criInvoiceIDStart", "criInvoiceIDStop", "criBatchIDStart",
+        "criBatchIDStop", "criTransactionTypeID", "criVoid", "criInvoiceStartDate", "criInvoiceStopDate", "criPreviouslyBilled") x
+    ORDER BY 1, 2, 9, x."InvoiceID"
+$$;
+
+-- The marked lines of srptFamilyFeesByClassroom: every line billed for the same child, program and month, with the
+-- report's total (UnadjustedReportTotal) and each repeat after the first taken back out (AdjustmentTotal, summed by
+-- the report into its adjusted total).
+CREATE OR REPLACE FUNCTION "srptFamilyFeesByClassroom_Duplicates"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criDataSource" integer DEFAULT 1, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criInvoiceIDStart" integer DEFAULT 0, "criInvoiceIDStop" integer DEFAULT 0, "criBatchIDStart" integer DEFAULT 0,
+    "criBatchIDStop" integer DEFAULT 0, "criTransactionTypeID" integer DEFAULT 0, "criVoid" integer DEFAULT 0,
+    "criInvoiceStartDate" timestamp DEFAULT NULL, "criInvoiceStopDate" timestamp DEFAULT NULL, "criPreviouslyBilled" integer DEFAULT 2)
+RETURNS TABLE ("ProviderName" text, "ClassName" text, "ProgramCode" text, "InvoiceID" integer, "InvoiceDate" timestamp,
+               "FamilyID" integer, "ParentName" text, "ChildID" integer, "ChildName" text, "TransactionType" text, "RateType" text,
+               "TransactionRate" numeric, "TotalUnits" numeric, "Total" numeric, "UnadjustedReportTotal" numeric, "AdjustmentTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT * FROM "rptcFamilyFeeLines"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramGroupID",
+        "criProgramID", "criSpecialistID", "criProviderID", "criClassroomID", "criInvoiceIDStart", "criInvoiceIDStop", "criBatchIDStart",
+        "criBatchIDStop", "criTransactionTypeID", "criVoid", "criInvoiceStartDate", "criInvoiceStopDate", "criPreviouslyBilled")),
+    d AS (SELECT x.*, row_number() OVER (PARTITION BY x."ChildID", x."ProgramCode", date_trunc('month', l."StartDate") ORDER BY x."InvoiceID") n
+          FROM x JOIN "tblARLedger" l ON l."LedgerID" = x."LedgerID" WHERE x."DuplicateMarker" = '*')
+    SELECT d."ProviderName", d."ClassName", d."ProgramCode", d."InvoiceID", d."InvoiceDate", d."FamilyID", d."ParentName", d."ChildID",
+           d."ChildName", d."TransactionType", d."RateType", d."TransactionRate", d."TotalUnits", d."Total",
+           (SELECT sum(x."Total") FROM x), CASE WHEN d.n > 1 THEN -d."Total" ELSE 0 END
+    FROM d ORDER BY d."ChildName", d."InvoiceID"
+$$;
+
+-- Each weekday of the range, each child scheduled in the classroom (SortBy: the child's name; SortBy 1 sorts by the
+-- start time) with a 1 in every half-hour from 7:30 to 22:00 that the schedule's hours cover; ChildCount is the
+-- day's children in the classroom, MaximumEnrollment the classroom's. AgencyOwnedCenter 1 keeps agency-owned centers.
+CREATE OR REPLACE FUNCTION "srptHourlyChildCount_Default"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS TABLE ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
+               "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint,
+               "FooterFlag" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer,
+               "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer,
+               "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer,
+               "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer,
+               "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", cl."MaximumEnrollment", g::timestamp d,
+               c."LastName" || ', ' || c."FirstName" "Child", min(sd."StartTime"::time) t1, max(sd."StopTime"::time) t2
+        FROM "tblSchedule" s
+        JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        CROSS JOIN generate_series(greatest("criStartDate", s."StartDate")::date, least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date, interval '1 day') g
+        WHERE extract(isodow FROM g) < 6 AND sd."StartTime" IS NOT NULL AND sd."StopTime" IS NOT NULL
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")
+        GROUP BY 1, 2, 3, 4, 5, 6, 7)
+    SELECT 1, k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."MaximumEnrollment", k.d, to_char(k.d, 'FMDay'), k."Child",
+           count(*) OVER (PARTITION BY k."ClassroomID", k.d), 0,
+           (t1 <= '07:30' AND t2 > '07:30')::int, (t1 <= '08:00' AND t2 > '08:00')::int, (t1 <= '08:30' AND t2 > '08:30')::int,
+           (t1 <= '09:00' AND t2 > '09:00')::int, (t1 <= '09:30' AND t2 > '09:30')::int, (t1 <= '10:00' AND t2 > '10:00')::int,
+           (t1 <= '10:30' AND t2 > '10:30')::int, (t1 <= '11:00' AND t2 > '11:00')::int, (t1 <= '11:30' AND t2 > '11:30')::int,
+           (t1 <= '12:00' AND t2 > '12:00')::int, (t1 <= '12:30' AND t2 > '12:30')::int, (t1 <= '13:00' AND t2 > '13:00')::int,
+           (t1 <= '13:30' AND t2 > '13:30')::int, (t1 <= '14:00' AND t2 > '14:00')::int, (t1 <= '14:30' AND t2 > '14:30')::int,
+           (t1 <= '15:00' AND t2 > '15:00')::int, (t1 <= '15:30' AND t2 > '15:30')::int, (t1 <= '16:00' AND t2 > '16:00')::int,
+           (t1 <= '16:30' AND t2 > '16:30')::int, (t1 <= '17:00' AND t2 > '17:00')::int, (t1 <= '17:30' AND t2 > '17:30')::int,
+           (t1 <= '18:00' AND t2 > '18:00')::int, (t1 <= '18:30' AND t2 > '18:30')::int, (t1 <= '19:00' AND t2 > '19:00')::int,
+           (t1 <= '19:30' AND t2 > '19:30')::int, (t1 <= '20:00' AND t2 > '20:00')::int, (t1 <= '20:30' AND t2 > '20:30')::int,
+           (t1 <= '21:00' AND t2 > '21:00')::int, (t1 <= '21:30' AND t2 > '21:30')::int, (t1 <= '22:00' AND t2 > '22:00')::int
+    FROM k ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN "criSortBy" = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+$$;
+
+-- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.
+CREATE OR REPLACE FUNCTION "rptcAgencyFooters"()
+RETURNS TABLE ("FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT a1."Location", a1."Phone", a1."Address1" || ', ' || a1."City" || ', ' || a1."State" || ' ' || a1."ZipCode", a1."Website",
+           a2."Location", a2."Phone", a2."Address1" || ', ' || a2."City" || ', ' || a2."State" || ' ' || a2."ZipCode",
+           a5."Location", a5."Phone", a5."Address1" || ', ' || a5."City" || ', ' || a5."State" || ' ' || a5."ZipCode",
+           a6."Location", a6."Phone", a6."Address1" || ', ' || a6."City" || ', ' || a6."State" || ' ' || a6."ZipCode"
+    FROM (SELECT 1) x
+    LEFT JOIN "tblAgency" a1 ON a1."AgencyID" = 1 LEFT JOIN "tblAgency" a2 ON a2."AgencyID" = 2
+    LEFT JOIN "tblAgency" a5 ON a5."AgencyID" = 5 LEFT JOIN "tblAgency" a6 ON a6."AgencyID" = 6
+$$;
+
+-- Each family's fees paid in the range (applied cash receipts) for its tax certificate, with the agency's name and
+-- address. FamilyTermShow 1 keeps families terminated in [TermFrom, TermTo], 2 those not terminated, 0 all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeTaxCertificateReport"("criFamilyID" integer DEFAULT 0, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criFamilyTermShow" integer DEFAULT 0,
+    "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "SecondaryFamilyName" text, "FamilyAddress" text, "FamilyCity" text,
+               "FamilyState" text, "FamilyZip" text, "PrimarySSN" text, "SecondarySSN" text, "StartYear" integer, "Total" numeric,
+               "AgencyName" text, "TaxID" text, "Image" bytea,
+               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
+           trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode", f."PrimarySSN", f."SecondarySSN",
+           extract(year FROM "criStartDate")::int, (SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
+               AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date) t,
+           a."AgencyName", a."FederalIDNumber", NULL::bytea,
+           af.*
+    FROM "tblFamily" f
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = (SELECT min("AgencyID") FROM "tblAgency")
+    CROSS JOIN "rptcAgencyFooters"() af
+    WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate"::date BETWEEN coalesce("criFamilyTermFrom", '-infinity')::date
+                                                     AND coalesce("criFamilyTermTo", 'infinity')::date))
+      AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
+      AND EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
+                  AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date)
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName"
+$$;
+
+-- A queued payment plan: one row per invoice named in its InvoiceIDs list (the invoice's date, service dates and
+-- open fee amount), with the plan's family, total and text, and the agency footers.
+CREATE OR REPLACE FUNCTION "srptFamilyPaymentPlanQueue"("criPaymentPlanQueueID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "CreationDate" timestamp, "TotalAmount" numeric, "NOAText" text,
+               "InvoiceDate" timestamp, "ServiceDates" text, "Amount" numeric, "Image" bytea,
+               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
+               "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT q."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", q."CreationDate", q."TotalAmount", q."Description",
+           i."InvoiceDate", to_char(i.s, 'MM/DD/YYYY') || ' - ' || to_char(i.e, 'MM/DD/YYYY'), i.amt, NULL::bytea,
+           af.*
+    FROM "tblFamilyPaymentPlanQueue" q
+    JOIN "tblFamily" f ON f."FamilyID" = q."FamilyID"
+    LEFT JOIN LATERAL (SELECT min(l."InvoiceDate") "InvoiceDate", min(l."StartDate") s, max(l."StopDate") e, sum(l."Total") amt
+                       FROM "tblARLedger" l
+                       WHERE l."InvoiceID"::text = ANY (string_to_array(replace(coalesce(q."InvoiceIDs", ''), ' ', ''), ','))
+                         AND NOT coalesce(l."Void", false)
+                       GROUP BY l."InvoiceID") i ON true
+    CROSS JOIN "rptcAgencyFooters"() af
+    WHERE q."PaymentPlanQueueID" = "criPaymentPlanQueueID"
+    ORDER BY i."InvoiceDate"
+$$;
+
+-- Family fee listing: each income/fee record whose effective date is in the range, with the family's size, income and
+-- the full- and part-time fees of the fee schedule (tsysFamilyFee) in force then for them, and each of the family's
+-- children's schedule lines in force on that date (program, hours, days, provider, classroom). BilledStatus true keeps
+-- the families billed a fee in the range; FamilyStatusID true those not terminated; ExcludeLOA leaves children on
+-- leave out; waived fees are left out unless IncludeWaivedFee.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeListing"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criBilledStatus" boolean DEFAULT false, "criFamilyStatusID" boolean DEFAULT false, "criShowActiveChildren" boolean DEFAULT false,
+    "criShowScheduleData" boolean DEFAULT false, "criShowCriteria" boolean DEFAULT false, "criExcludeLOA" boolean DEFAULT false,
+    "criIncludeWaivedFee" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "ParentName" text, "SpecialistsName" text, "EffectiveDate" timestamp, "FamilyFeeEffectiveDate" timestamp,
+               "IncomeTotal" numeric, "FamilySize" integer, "FamilyFeeType" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "BilledStatus" text, "FamilyCount" bigint, "ChildID" integer, "ChildName" text, "ScheduleID" integer, "StartDate" timestamp,
+               "StopDate" timestamp, "ProviderName" text, "ClassName" text, "PrimaryTeacher" text, "ProgramCode" text, "PaymentType" text,
+               "StartTime" timestamp, "StopTime" timestamp, "WeeklyHours" numeric, "Variable" boolean, "Sunday" boolean, "Monday" boolean,
+               "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "Cri_DivisionName" text, "Cri_SpecialistName" text, "Cri_ProviderName" text, "Cri_ClassroomName" text, "Cri_ProgramName" text,
+               "Cri_ProgramGroupName" text, "Cri_EffectiveDateFrom" timestamp, "Cri_EffectiveDateTo" timestamp, "Cri_BilledStatus" text,
+               "Cri_FamilyStatus" text, "Cri_ExcludeLOAChildren" text, "Cri_IncludeWaivedFee" text)
+LANGUAGE sql STABLE AS $$
+    WITH i AS (
+        SELECT h.*, f."PrimaryFirstName" || ' ' || f."PrimaryLastName" "ParentName",
+               EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."FamilyID" = f."FamilyID" AND NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL
+                       AND l."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')) billed,
+               (SELECT string_agg(sp."FirstName" || ' ' || sp."LastName", ', ') FROM "tlnkFamilySpecialist" fs
+                JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID" WHERE fs."FamilyID" = f."FamilyID") spec
+        FROM "tblFamilyIncomeFeeHistory" h JOIN "tblFamily" f ON f."FamilyID" = h."FamilyID"
+        WHERE h."EffectiveDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criIncludeWaivedFee", false) OR NOT (coalesce(h."WaiveFee", false) OR coalesce(f."WaiveFee", false)))
+          AND (NOT coalesce("criFamilyStatusID", false) OR f."TermDate" IS NULL OR f."TermDate" > h."EffectiveDate"))
+    SELECT i."FamilyID", i."ParentName", i.spec, i."EffectiveDate", i."FamilyFeeEffectiveDate", i."IncomeTotal", i."Size"::int,
+           i."FamilyFeeType"::int, ff."FTFee", ff."PTFee", CASE WHEN i.billed THEN 'Billed' ELSE 'Not billed' END,
+           count(*) OVER (PARTITION BY i."FamilyID"), c."ChildID", c."LastName" || ', ' || c."FirstName", s."ScheduleID", s."StartDate", s."StopDate",
+           pr."ProviderName", cl."ClassName", NULL::text, p."ProgramCode", pt."PaymentType", sd."StartTime", sd."StopTime", sd."WeeklyHours", sd."Variable",
+           d.d[1], d.d[2], d.d[3], d.d[4], d.d[5], d.d[6], d.d[7],
+           (SELECT x."Division" FROM "tlkpDivision" x WHERE x."DivisionID" = "criDivisionID"),
+           (SELECT x."FirstName" || ' ' || x."LastName" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = "criSpecialistID"),
+           (SELECT x."ProviderName" FROM "tblProvider" x WHERE x."ProviderID" = "criProviderID"),
+           (SELECT x."ClassName" FROM "tblClassroom" x WHERE x."ClassroomID" = "criClassroomID"),
+           (SELECT x."ProgramName" FROM "tblProgram" x WHERE x."ProgramID" = "criProgramID"),
+           (SELECT x."ProgramGroup" FROM "tlkpProgramGroup" x WHERE x."ProgramGroupID" = "criProgramGroupID"),
+           "criStartDate", "criStopDate", CASE WHEN "criBilledStatus" THEN 'Billed' ELSE 'All' END,
+           CASE WHEN "criFamilyStatusID" THEN 'Active' ELSE 'All' END, CASE WHEN "criExcludeLOA" THEN 'Yes' ELSE 'No' END,
+           CASE WHEN "criIncludeWaivedFee" THEN 'Yes' ELSE 'No' END
+    FROM i
+    JOIN "tblChild" c ON c."FamilyID" = i."FamilyID"
+    JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" AND s."StartDate" <= i."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= i."EffectiveDate"
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN LATERAL (SELECT array_agg(EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = sd."ScheduleDetailID"
+                                                AND dd."DayID" = k) ORDER BY k) d FROM generate_series(1, 7) k) d ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x
+                       WHERE x."FamilySize" = i."Size" AND x."FamilyIncome" <= coalesce(i."IncomeTotal", 0) AND x."EffectiveDate" <= i."EffectiveDate"
+                         AND (x."RateTypeID" IS NULL OR x."RateTypeID" = sd."RateTypeID")
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC, x."RateTypeID" NULLS LAST LIMIT 1) ff ON true
+    WHERE (NOT coalesce("criBilledStatus", false) OR i.billed)
+      AND (NOT coalesce("criShowActiveChildren", false) OR c."TermDate" IS NULL)
+      AND (NOT coalesce("criExcludeLOA", false) OR NOT coalesce(c."LOA", false))
+      AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID") AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+    ORDER BY i."ParentName", i."FamilyID", i."EffectiveDate", 14
+$$;
+
+-- Families whose certification stops in the range, each with its children and their schedules in force at the stop
+-- date. FamilyTerm/ChildTerm: 1 the terminated, 2 those not terminated, 0 all; AgencyOwnedCenter 1 agency-owned
+-- centers, 0 the others, 2 all; Language 1 Spanish, 0 English, 2 all; RequireActiveSchedule keeps families with a
+-- schedule in force at the stop date. SortOption 2 sorts by the stop date, 3 by provider, else by family name.
+CREATE OR REPLACE FUNCTION "srptFamilyRecertification"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1,
+    "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2, "criLanguage" integer DEFAULT 2,
+    "criRequireActiveSchedule" boolean DEFAULT false, "criShowChildren" boolean DEFAULT false, "criShowSchedule" boolean DEFAULT false,
+    "criShowCriteria" boolean DEFAULT false, "criShowPrimarySpecialist" integer DEFAULT 1)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "CaseNumber" text, "PrimaryHomePhone" text, "Address1" text, "City" text,
+               "State" text, "ZipCode" text, "MailAddress1" text, "MailCity" text, "MailState" text, "MailZipCode" text,
+               "CertStartDate" timestamp, "CertStopDate" timestamp, "Status" text, "Spanish" text, "FamilyTerm" timestamp,
+               "PrimarySpecialistName" text, "ChildID" integer, "ChildName" text, "ChildTerm" timestamp, "ScheduleID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ProviderName" text, "ProgramName" text, "AgencyOwnedCenter" boolean,
+               "FamilyNameSort" text, "CertStopDateSort" timestamp, "ProviderNameSort" text,
+               "Cri_StartDate" timestamp, "Cri_StopDate" timestamp, "Cri_Division" text, "Cri_SpecialistName" text, "Cri_ProgramGroup" text,
+               "Cri_ProviderName" text, "Cri_FamilyTerm" text, "Cri_ChildTerm" text, "Cri_AgencyOwned" text, "Cri_Language" text,
+               "Cri_SortBy" text, "Cri_RequiredActiveSchedule" text, "Forms" text, "frptFamilyRecertification" text, "chkShowChildren" boolean)
+LANGUAGE sql STABLE AS $$
+    WITH fam AS (
+        SELECT f.* FROM "tblFamily" f
+        WHERE f."CertStopDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criFamilyTerm", 0) NOT IN (1, 2) OR (f."TermDate" IS NOT NULL) = ("criFamilyTerm" = 1))
+          AND (coalesce("criLanguage", 2) NOT IN (0, 1) OR coalesce(f."Spanish", false) = ("criLanguage" = 1))
+          AND (NOT coalesce("criRequireActiveSchedule", false) OR EXISTS (SELECT 1 FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+               WHERE c."FamilyID" = f."FamilyID" AND s."StartDate" <= f."CertStopDate" AND coalesce(s."StopDate", 'infinity') >= f."CertStopDate")))
+    SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."CaseNumber", f."PrimaryHomePhone", f."Address1", f."City",
+           f."State", f."ZipCode", f."MailAddress1", f."MailCity", f."MailState", f."MailZipCode", f."CertStartDate", f."CertStopDate",
+           CASE WHEN f."TermDate" IS NULL THEN 'Active' ELSE 'Terminated' END, CASE WHEN f."Spanish" THEN 'Yes' ELSE 'No' END, f."TermDate",
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           c."ChildID", c."LastName" || ', ' || c."FirstName", c."TermDate", s."ScheduleID", s."StartDate", s."StopDate", pr."ProviderName",
+           (SELECT p."ProgramName" FROM "tblScheduleDetail" sd JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID" WHERE sd."ScheduleID" = s."ScheduleID" LIMIT 1),
+           pr."AgencyOwnedCenter", upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."CertStopDate", upper(coalesce(pr."ProviderName", '')),
+           "criStartDate", "criStopDate", (SELECT x."Division" FROM "tlkpDivision" x WHERE x."DivisionID" = "criDivisionID"),
+           (SELECT x."FirstName" || ' ' || x."LastName" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = "criSpecialistID"),
+           (SELECT x."ProgramGroup" FROM "tlkpProgramGroup" x WHERE x."ProgramGroupID" = "criProgramGroupID"),
+           (SELECT x."ProviderName" FROM "tblProvider" x WHERE x."ProviderID" = "criProviderID"),
+           CASE "criFamilyTerm" WHEN 1 THEN 'Terminated' WHEN 2 THEN 'Active' ELSE 'All' END,
+           CASE "criChildTerm" WHEN 1 THEN 'Terminated' WHEN 2 THEN 'Active' ELSE 'All' END,
+           CASE "criAgencyOwnedCenter" WHEN 1 THEN 'Yes' WHEN 0 THEN 'No' ELSE 'All' END,
+           CASE "criLanguage" WHEN 1 THEN 'Spanish' WHEN 0 THEN 'English' ELSE 'All' END,
+           CASE "criSortOption" WHEN 2 THEN 'Certification stop date' WHEN 3 THEN 'Provider' ELSE 'Family name' END,
+           CASE WHEN "criRequireActiveSchedule" THEN 'Yes' ELSE 'No' END, NULL::text, NULL::text, "criShowChildren"
+    FROM fam f
+    LEFT JOIN "tblChild" c ON c."FamilyID" = f."FamilyID" AND (coalesce("criChildTerm", 0) NOT IN (1, 2) OR (c."TermDate" IS NOT NULL) = ("criChildTerm" = 1))
+    LEFT JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" AND s."StartDate" <= f."CertStopDate" AND coalesce(s."StopDate", 'infinity') >= f."CertStopDate"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+      AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+           WHERE sd."ScheduleID" = s."ScheduleID" AND p."ProgramGroupID" = "criProgramGroupID"))
+    ORDER BY CASE "criSortOption" WHEN 2 THEN to_char(f."CertStopDate", 'YYYYMMDD') WHEN 3 THEN upper(coalesce(pr."ProviderName", '')) ELSE '' END,
+             upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."FamilyID", 20
+$$;
+
+-- The intake form of a family at a provider: one row per child of the family (numbered, two to a section), with the
+-- parents, the primary specialist, the provider and its type, and the intake's values as given on the criteria
+-- (transaction type, Trustline pending, Cal-Learn case, intake and authorization due dates). ChildAge is in whole years.
+CREATE OR REPLACE FUNCTION "srptFamilyIntake"("criProviderID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0,
+    "criIntakeTransactionTypeID" integer DEFAULT 0, "criTrustlinePending" boolean DEFAULT false, "criCalLearnCase" boolean DEFAULT false,
+    "criIntakeDate" timestamp DEFAULT NULL, "criAuthorizationDueDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "CaseNumber" text, "PrimaryFirstName" text, "PrimaryLastName" text, "PrimaryPID" text,
+               "PrimaryActivity" text, "SecondaryFirstName" text, "SecondaryLastName" text, "SecondaryPID" text, "SecondaryActivity" text,
+               "NativeLanguageCode" text, "GAINNumber" text, "MCCRAddDate" timestamp, "CashAidTermDate" timestamp,
+               "SpecialistFirstName" text, "SpecialistLastName" text, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ExemptCenter" text, "LicensedCenter" text, "ChildNumber" integer, "SectionNumber" integer, "ChildID" integer,
+               "ChildFirstName" text, "ChildLastName" text, "ChildDOB" timestamp, "ChildAge" integer, "GEARSCID" text,
+               "IntakeTransactionType" text, "TrustlinePending" text, "CalLearnCaseYes" text, "CalLearnCaseNo" text,
+               "IntakeDate" timestamp, "AuthorizationDueDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."CaseNumber", f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryGEARSClientID",
+           CASE WHEN f."ActivityP" THEN 'Yes' ELSE 'No' END, f."SecondaryFirstName", f."SecondaryLastName", f."SecondaryGEARSClientID",
+           CASE WHEN f."ActivityS" THEN 'Yes' ELSE 'No' END, nl."NativeLanguageCode", f."CalWORKsID", f."FirstServedDate", f."CashAidTermDate",
+           sp."FirstName", sp."LastName", pr."ProviderID", pr."ProviderName", pt."ProviderType",
+           CASE WHEN pt."ProviderTypeExempt" THEN 'X' ELSE '' END, CASE WHEN NOT coalesce(pt."ProviderTypeExempt", true) THEN 'X' ELSE '' END,
+           (row_number() OVER w)::int, ((row_number() OVER w + 1) / 2)::int, c."ChildID", c."FirstName", c."LastName", c."BirthDate",
+           extract(year FROM age(coalesce("criIntakeDate", current_date), c."BirthDate"))::int, c."GEARSClientID",
+           (SELECT t."IntakeTransactionType" FROM "tlkpIntakeTransactionType" t WHERE t."IntakeTransactionTypeID" = "criIntakeTransactionTypeID"),
+           CASE WHEN "criTrustlinePending" THEN 'X' ELSE '' END, CASE WHEN "criCalLearnCase" THEN 'X' ELSE '' END,
+           CASE WHEN "criCalLearnCase" THEN '' ELSE 'X' END, "criIntakeDate", "criAuthorizationDueDate"
+    FROM "tblFamily" f
+    JOIN "tblChild" c ON c."FamilyID" = f."FamilyID" AND c."TermDate" IS NULL
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = "criProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = pr."ProviderTypeID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = f."PrimaryNativeLanguageID"
+    LEFT JOIN LATERAL (SELECT s."FirstName", s."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" s ON s."SpecialistID" = fs."SpecialistID"
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    WHERE f."FamilyID" = "criFamilyID"
+      AND (coalesce("criProviderID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" AND s."ProviderID" = "criProviderID"))
+    WINDOW w AS (ORDER BY c."BirthDate", c."ChildID")
+    ORDER BY c."BirthDate", c."ChildID"
+$$;
+
+-- Food program eligibility for the month: each child scheduled then in a classroom (not excluded from the food
+-- program), with the family's food program size and income from its latest income record by the month's end and
+-- the eligibility band (tlkpFoodProgramEligibility in force then) they fall in: Free, Reduced or Base by the status
+-- code F/R/B; families on cash aid and foster children are categorically free. Races as 1/0 from the child's races.
+-- ChildCareCenter 1 keeps agency-owned centers; SortBy 1 sorts by child name within the classroom, else by child ID.
+CREATE OR REPLACE FUNCTION "srptFoodProgramEligibility"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criChildCareCenter" integer DEFAULT 1, "criReportFormat" integer DEFAULT 2, "criSortBy" integer DEFAULT 2)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "ChildID" integer, "FirstName" text,
+               "LastName" text, "FirstEnrolled" timestamp, "FirstServedDate" timestamp, "FoodProgramCertDate" timestamp, "TrasnferDate" timestamp,
+               "BeginDate" timestamp, "EndDate" timestamp, "EligibilityStatus" text, "Free" integer, "Reduced" integer, "Base" integer,
+               "CategoricalFree" integer, "SubsidizedCare" integer, "FosterChild" integer, "Indian" integer, "Asian" integer, "Black" integer,
+               "Hawaiian" integer, "Caucasian" integer, "ReportTotal" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT DISTINCT ON (c."ChildID", s."ClassroomID") s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", c."ChildID", c."FirstName",
+               c."LastName", c."FirstEnrolled", f."FirstServedDate", f."OnAid", coalesce(c."FosterChild", false) foster, f."FamilyID"
+        FROM "tblSchedule" s
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+          AND NOT coalesce(c."ExcludeFromFoodProgram", false) AND NOT coalesce(f."ExcludeFromFoodProgram", false)
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")),
+    e AS (
+        SELECT k.*, h."FoodProgramCertDate" cert,
+               CASE WHEN k."OnAid" OR k.foster THEN 'F' ELSE trim(st."FoodProgramEligibilityStatusCode") END code,
+               CASE WHEN k."OnAid" OR k.foster THEN 'Free' ELSE st."FoodProgramEligibilityStatus" END status
+        FROM k
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = k."FamilyID" AND h."EffectiveDate" <= "criStopDate"
+                           ORDER BY h."EffectiveDate" DESC LIMIT 1) h ON true
+        LEFT JOIN LATERAL (SELECT x."FoodProgramEligibilityStatusID" FROM "tlkpFoodProgramEligibility" x
+                           WHERE x."FamilySize" = coalesce(h."FoodProgramSize", h."Size") AND x."EffectiveDate" <= "criStopDate"
+                             AND coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) BETWEEN x."IncomeStart" AND coalesce(x."IncomeStop", 'infinity')
+                             AND NOT coalesce(h."WaiveFoodProgramEligibility", false)
+                           ORDER BY x."EffectiveDate" DESC LIMIT 1) b ON true
+        LEFT JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = b."FoodProgramEligibilityStatusID")
+    SELECT e."ProviderID", e."ProviderName", e."ClassroomID", e."ClassName", e."ChildID", e."FirstName", e."LastName", e."FirstEnrolled",
+           e."FirstServedDate", e.cert, NULL::timestamp, "criStartDate", "criStopDate", e.status,
+           (e.code = 'F')::int, (e.code = 'R')::int, (e.code = 'B')::int, (e."OnAid" OR e.foster)::int, 1, e.foster::int,
+           r.x[1], r.x[2], r.x[3], r.x[4], r.x[5], count(*) OVER ()
+    FROM e
+    LEFT JOIN LATERAL (SELECT ARRAY[bool_or(rc."Race" ILIKE '%indian%')::int, bool_or(rc."Race" ILIKE '%asian%')::int,
+                                    bool_or(rc."Race" ILIKE '%black%')::int, bool_or(rc."Race" ILIKE '%hawaiian%')::int,
+                                    bool_or(rc."Race" ILIKE '%white%' OR rc."Race" ILIKE '%caucasian%')::int] x
+                       FROM "tlnkChildRace" cr JOIN "tlkpRace" rc ON rc."RaceID" = cr."RaceID" WHERE cr."ChildID" = e."ChildID") r ON true
+    ORDER BY e."ProviderName", e."ClassName", CASE WHEN "criSortBy" = 1 THEN e."LastName" || ', ' || e."FirstName" ELSE lpad(e."ChildID"::text, 10, '0') END
+$$;
+
+-- The food program eligibility report's editable header: the sponsoring agency's name, kept as an option.
+CREATE OR REPLACE FUNCTION "spFoodProgramEligibility_RetrieveHeaderData"()
+RETURNS TABLE ("AgencyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT o."OptionValue" FROM "tlkpOption" o WHERE o."OptionName" = 'FoodProgramEligibilityAgencyName' ORDER BY o."OptionID" LIMIT 1), '')
+$$;
+
+CREATE OR REPLACE FUNCTION "spFoodProgramEligibility_ModifyHeaderData"("criAgencyName" text DEFAULT '')
+RETURNS TABLE ("AgencyName" text)
+LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE "tlkpOption" SET "OptionValue" = "criAgencyName" WHERE "OptionName" = 'FoodProgramEligibilityAgencyName';
+    IF NOT FOUND THEN
+        INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+        SELECT coalesce(max("OptionID"), 0) + 1, 'FoodProgramEligibilityAgencyName', "criAgencyName" FROM "tlkpOption";
+    END IF;
+    RETURN QUERY SELECT "criAgencyName";
+END $$;
