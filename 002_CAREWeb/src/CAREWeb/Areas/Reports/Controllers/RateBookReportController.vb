@@ -9,6 +9,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
     Protected Overrides Sub OnActionExecuting(ByVal filterContext As ActionExecutingContext)
       MyBase.OnActionExecuting(filterContext)
+      SetSecurityInformation("SetupRateBookForm")
     End Sub
 
     Function Index() As ActionResult

@@ -8,8 +8,9 @@ Public Class RegionalMarketRateReportController
     Inherits ReportController
 
     Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
-        ' No rules or object name are set here, so this page gets no client-side validation list.
+        ' No rules are set here, so this page gets no client-side validation list; the rights are the setup form's.
         MyBase.OnActionExecuting(filterContext)
+        SetSecurityInformation("SetupRegionalMarketRateForm")
     End Sub
 
     Function Index() As ActionResult

@@ -5,6 +5,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
         Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
             MyBase.OnActionExecuting(filterContext)
+            SetSecurityInformation("SetupSchoolDistrictForm")
         End Sub
 
         Function Index() As ActionResult

@@ -1,0 +1,5 @@
+<%@ Page Title="Rate Book Aging" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Rate Book Aging</h2>
+    <% Html.RenderPartial("ReportCriteria", "DisplayReport DivisionID DaysNotice isExcelExport*1:Excel_landscape|2:Excel_portrait") %>
+</asp:Content>

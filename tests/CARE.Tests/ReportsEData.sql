@@ -1,0 +1,68 @@
+-- Rows for the report tests of ReportsETests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
+-- voided payment, a waived-fee income history, a rate book with a rate to age 4, a regional market rate, a school
+-- district with a school, a group with rights on two security objects, the administrator's rights on the family and
+-- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, and the export
+-- date of its payment.
+DO $$
+DECLARE
+    fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
+    kid int := (SELECT "ChildID" FROM "tblChild" WHERE "LastName" = 'Kid__T__');
+    sch int := (SELECT "ScheduleID" FROM "tblSchedule" WHERE "ChildID" = kid);
+    prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
+    pt int := (SELECT "PaymentTypeID" FROM "tlkpPaymentType" WHERE "PaymentType" = 'Care __T__');
+    rt int; ct int; ab int; ptp int; rmr int; rb int; rbd int; dd int; grp int; o1 int; o2 int;
+    sd int := (SELECT coalesce(max("SchoolDistrictID"), 0) + 1 FROM "tlkpSchoolDistrict");
+    k text[];
+BEGIN
+    -- Other tests add lookups with the highest key plus one: the identities go on past them.
+    FOREACH k SLICE 1 IN ARRAY ARRAY[['tlkpRateType', 'RateTypeID'], ['tlkpCareTime', 'CareTimeID'], ['tlkpAgeBracket', 'AgeBracketId'],
+        ['tlkpProviderType', 'ProviderTypeID'], ['tblRateBook', 'RateBookID'], ['tlkpRateBookDetailDescription', 'RateBookDetailDescriptionID'],
+        ['tblRateBookDetail', 'RateBookDetailID'], ['tblRateBookDetailRate', 'RateBookDetailRateID'], ['tlkpRMRDescription', 'RMRDescriptionID'],
+        ['tlkpRegionalMarketRate', 'RegionalMarketRateID'], ['tlkpGroup', 'GroupID'], ['tlnkSecurity', 'SecurityID'],
+        ['tlnkFamilySecurity', 'FamlySecurityID'], ['tlnkProviderSecurity', 'ProviderSecurityID'],
+        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
+                       '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
+    END LOOP;
+    INSERT INTO "tlkpRateType" ("RateType") VALUES ('Monthly __T__') RETURNING "RateTypeID" INTO rt;
+    INSERT INTO "tlkpCareTime" ("CareTime") VALUES ('Full __T__') RETURNING "CareTimeID" INTO ct;
+    INSERT INTO "tlkpAgeBracket" ("AgeBracket", "MinAge") VALUES ('Toddler __T__', 2) RETURNING "AgeBracketId" INTO ab;
+    INSERT INTO "tlkpProviderType" ("ProviderType", "ProviderTypeExempt") VALUES ('Center __T__', false) RETURNING "ProviderTypeID" INTO ptp;
+    INSERT INTO "tblAPLedger" ("LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
+        "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
+        "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
+    SELECT '2026-04-02', NULL, 2, 7002, fam, kid, "ProgramID", sch, prov, '2026-03-01', '2026-03-31', pt, rt, ct, 321.09, 1, 321.09,
+        false, 1, true, false, false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "IncomeTotal", "Size", "FamilyFeeType", "WaiveFee",
+        "WaiveFoodProgramEligibility", "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 2345.67, 3, 1, true, false, false);
+    INSERT INTO "tblRateBook" ("ProviderID", "RateBookName") VALUES (prov, 'Book __T__') RETURNING "RateBookID" INTO rb;
+    INSERT INTO "tlkpRateBookDetailDescription" ("RateBookDetailDescription", "FullFee", "PaymentTypeID") VALUES ('Toddler care __T__', false, pt)
+        RETURNING "RateBookDetailDescriptionID" INTO dd;
+    INSERT INTO "tblRateBookDetail" ("RateBookID", "RateBookDetailDescriptionID") VALUES (rb, dd) RETURNING "RateBookDetailID" INTO rbd;
+    INSERT INTO "tblRateBookDetailRate" ("RateBookDetailID", "EffectiveDate", "StartAge", "StopAge", "RateTypeID", "FullTimeRate", "PartTimeRate")
+        VALUES (rbd, '2026-01-01', 2, 4, rt, 876.54, 432.1);
+    UPDATE "tblScheduleDetail" SET "RateBookDetailID" = rbd WHERE "ScheduleID" = sch;
+    UPDATE "tblSchedule" SET "StopDate" = NULL WHERE "ScheduleID" = sch;
+    INSERT INTO "tlkpRMRDescription" ("RMRDescription") VALUES ('RMR __T__') RETURNING "RMRDescriptionID" INTO rmr;
+    INSERT INTO "tlkpRegionalMarketRate" ("RMRDescriptionID", "EffectiveDate", "ProviderTypeID", "AgeBracketID", "CareTimeID", "RateTypeID", "Rate")
+        VALUES (rmr, '2025-07-01', ptp, ab, ct, rt, 1111.22), (rmr, '2026-07-01', ptp, ab, ct, rt, 1333.44);
+    INSERT INTO "tlkpSchoolDistrict" ("SchoolDistrictID", "SchoolDistrict") VALUES (sd, 'District __T__');
+    INSERT INTO "tblSchool" ("SchoolID", "SchoolName", "SchoolDistrictID", "Inactive")
+        SELECT coalesce(max("SchoolID"), 0) + 1, 'School __T__', sd, false FROM "tblSchool";
+    INSERT INTO "tlkpGroup" ("GroupName", "DisplayLicenseExpirationNotice") VALUES ('Group __T__', false) RETURNING "GroupID" INTO grp;
+    INSERT INTO "tlkpObject" ("ObjectID", "ObjectTypeID", "ObjectName", "ObjectAlias") SELECT max("ObjectID") + 1, 1, 'ObjA__T__', 'Object A __T__' FROM "tlkpObject" RETURNING "ObjectID" INTO o1;
+    INSERT INTO "tlkpObject" ("ObjectID", "ObjectTypeID", "ObjectName", "ObjectAlias") SELECT max("ObjectID") + 1, 1, 'ObjB__T__', 'Object B __T__' FROM "tlkpObject" RETURNING "ObjectID" INTO o2;
+    INSERT INTO "tlnkSecurity" ("GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (grp, o1, true, true, false, false), (grp, o2, true, false, false, false);
+    INSERT INTO "tlnkFamilySecurity" ("UserID", "FamilyID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (1, fam, true, false, false, false);
+    INSERT INTO "tlnkProviderSecurity" ("UserID", "ProviderID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (1, prov, true, true, false, false);
+    UPDATE "tblFamily" SET "PrimaryCellPhone" = '(555) ' || fam WHERE "FamilyID" = fam;
+    INSERT INTO "tblSMSLog" ("MessageID", "UserID", "PhoneNumber", "Description", "DateSend", "Send", "StatusID")
+        VALUES ('M__T__', 1, '555' || fam, 'Reminder __T__', '2026-02-03 09:00', true, 1);
+    INSERT INTO "tblProviderPaymentWaivedDelinquentFee" ("ChildID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Amount", "WaivedDelinquentFee")
+        VALUES (kid, prov, '2026-02-01', '2026-02-28', ct, rt, 25.5, 1);
+    INSERT INTO "tlkpTrustlineResults" ("ResultsDescription") VALUES ('Cleared __T__') RETURNING "TrustlineResultsID" INTO rt;
+    UPDATE "tblProvider" SET "TrustlinePacketDueDate" = '2026-01-10', "TrustlineReAppDate" = '2026-02-05', "TrustlineRetForCorrDate" = '2026-02-06',
+        "TrustlineResultsID" = rt, "TrustlineResultsDate" = '2026-02-07',
+        "TrustlineSpecialistID" = (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__') WHERE "ProviderID" = prov;
+    UPDATE "tblAPLedger" SET "ExportDate" = '2026-03-07' WHERE "ProviderID" = prov AND "Exported";
+END $$;
