@@ -19,7 +19,7 @@ Namespace GrapeCity.ActiveReports.Data
         Inherits CollectionBase
 
         Public Function Add(name As String) As Field
-            Dim f = Item(name)
+            Dim f = Find(name)
             If f Is Nothing Then
                 f = New Field() With {.Name = name}
                 List.Add(f)
@@ -27,15 +27,22 @@ Namespace GrapeCity.ActiveReports.Data
             Return f
         End Function
 
-        ' Nothing for a name that is neither a column nor added (the reports test for that).
+        ' While ReportStart runs a field is added on first use; afterwards a name that is neither a
+        ' column nor added is Nothing (the reports test for that).
+        Friend Opening As Boolean
+
         Default Public ReadOnly Property Item(name As String) As Field
             Get
-                For Each f As Field In List
-                    If String.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase) Then Return f
-                Next
-                Return Nothing
+                Return If(Find(name), If(Opening, Add(name), Nothing))
             End Get
         End Property
+
+        Private Function Find(name As String) As Field
+            For Each f As Field In List
+                If String.Equals(f.Name, name, StringComparison.OrdinalIgnoreCase) Then Return f
+            Next
+            Return Nothing
+        End Function
     End Class
 
 End Namespace

@@ -106,7 +106,17 @@ Namespace GrapeCity.ActiveReports
             Next
             ReDim ActiveGroups(Headers.Count - 1)
 
+            ' The data source opens first: its columns are fields holding the first record while ReportStart
+            ' runs, and ReportStart can reach the fields that DataInitialize adds.
+            Dim table = SourceTable()
+            If table IsNot Nothing Then
+                For Each col As DataColumn In table.Columns
+                    R.Fields.Add(col.ColumnName).Value = If(table.Rows.Count > 0, table.Rows(0)(col), Nothing)
+                Next
+            End If
+            R.Fields.Opening = True
             R.OnReportStart()
+            R.Fields.Opening = False
             For Each s As Section In R.Sections
                 For Each c As ARControl In s.Controls
                     Dim tb = TryCast(c, TextBox)
@@ -121,12 +131,6 @@ Namespace GrapeCity.ActiveReports
                 PageH = ps.PaperWidth
             End If
 
-            Dim table = SourceTable()
-            If table IsNot Nothing Then
-                For Each col As DataColumn In table.Columns
-                    R.Fields.Add(col.ColumnName)
-                Next
-            End If
             R.OnDataInitialize()
 
             Dim rowIndex = 0, rows = 0

@@ -130,7 +130,7 @@ Namespace GrapeCity.ActiveReports
         Public Function Evaluate(expr As String, lookup As Func(Of String, Object)) As Object
             Try
                 Dim p As New ExprParser(expr, lookup)
-                Return p.Sum()
+                Return p.Concat()
             Catch ex As Exception
                 Return Nothing
             End Try
@@ -153,7 +153,17 @@ Namespace GrapeCity.ActiveReports
                 Return If(pos < s.Length, s(pos), ChrW(0))
             End Function
 
-            Public Function Sum() As Object
+            ' a & b joins the two as text, after the arithmetic on each side.
+            Public Function Concat() As Object
+                Dim v = Sum()
+                While Peek() = "&"c
+                    pos += 1
+                    v = Format(v, Nothing, Nothing) & Format(Sum(), Nothing, Nothing)
+                End While
+                Return v
+            End Function
+
+            Private Function Sum() As Object
                 Dim v = Product()
                 While Peek() = "+"c OrElse Peek() = "-"c
                     Dim op = s(pos)
@@ -194,7 +204,7 @@ Namespace GrapeCity.ActiveReports
                 Dim c = Peek()
                 If c = "("c Then
                     pos += 1
-                    Dim v = Sum()
+                    Dim v = Concat()
                     Peek()
                     pos += 1
                     Return v
@@ -238,10 +248,10 @@ Namespace GrapeCity.ActiveReports
                     If Peek() <> "("c Then Return lookup(name)
                     ' nz(value, default): the default where value is null.
                     pos += 1
-                    Dim args As New List(Of Object) From {Sum()}
+                    Dim args As New List(Of Object) From {Concat()}
                     While Peek() = ","c
                         pos += 1
-                        args.Add(Sum())
+                        args.Add(Concat())
                     End While
                     Peek()
                     pos += 1

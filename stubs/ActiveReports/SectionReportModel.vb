@@ -171,27 +171,34 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         ' A designer Text that starts with "=" is an expression, kept for each run.
         Friend Expression As String
 
+        ' Value is the bound or assigned value; Text is what shows: the Value in its OutputFormat, until
+        ' Text itself is set (a designer's text shows until a value comes).
+        Private _text As String
+        Private _textSet As Boolean
+
         Public Property Value As Object
             Get
                 Return _value
             End Get
             Set(value As Object)
                 _value = value
+                _textSet = False
             End Set
         End Property
 
         Public Property Text As String
             Get
-                Return ReportText.Format(_value, OutputFormat, CurrencyCulture)
+                Return If(_textSet, _text, ReportText.Format(_value, OutputFormat, CurrencyCulture))
             End Get
             Set(value As String)
                 If value IsNot Nothing AndAlso value.StartsWith("=") AndAlso String.IsNullOrEmpty(DataField) Then Expression = value
-                _value = value
+                _text = value
+                _textSet = True
             End Set
         End Property
 
         Friend Overrides Sub Bind(value As Object)
-            _value = value
+            Me.Value = value
         End Sub
     End Class
 
