@@ -583,18 +583,6 @@ BEGIN
 END
 $$;
 
--- ScheduleNOACertificateRepository.RequiredDocuments: the provider documents the certificate asks for
--- (tlnkProviderNOARequiredDocument) when criAssigned is 1, else the others, by name.
-CREATE OR REPLACE FUNCTION "ScheduleProviderRequestDocumentation_RequiredDocuments"("criCertificateID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
-RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
-LANGUAGE sql STABLE AS $$
-    SELECT d."ProviderRequiredDocumentID", d."ProviderRequiredDocumentCode", d."ProviderRequiredDocument", d."PortalCode"
-    FROM "tlkpProviderRequiredDocument" d
-    WHERE EXISTS (SELECT 1 FROM "tlnkProviderNOARequiredDocument" l WHERE l."CertificateID" = "criCertificateID"
-                  AND l."ProviderRequiredDocumentID" = d."ProviderRequiredDocumentID") = (coalesce("criAssigned", 0) = 1)
-    ORDER BY d."ProviderRequiredDocument"
-$$;
-
 -- ChildAbsenceRepository.CountAbsences (the absences tab's counts): the child's days of absence in the fiscal
 -- year (from 1 July) of today: excused and unexcused types, best-interest (BI) and unexcused-paid (UP) days.
 CREATE OR REPLACE FUNCTION "sfrmChild_AbsenceCount"("criChildID" integer DEFAULT NULL)
@@ -913,4 +901,54 @@ RETURNS void
 LANGUAGE sql AS $$
     UPDATE "tlnkFamilyReminder" r SET "SpecialistID" = "criNewPrimarySpecialistID", "UpdateDate" = localtimestamp
     WHERE r."FamilyID" = "criFamilyID" AND r."SpecialistID" IS NOT DISTINCT FROM "criOldPrimarySpecialistID" AND r."CompletionDate" IS NULL
+$$;
+
+-- The provider documents among the linked ones (criAssigned 1), or the others, by name: the required-document
+-- lists of a schedule's certificate and of a provider's request for documentation.
+CREATE OR REPLACE FUNCTION "ProviderRequiredDocumentChoice"("linked" integer[], "criAssigned" smallint)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocumentID", d."ProviderRequiredDocumentCode", d."ProviderRequiredDocument", d."PortalCode"
+    FROM "tlkpProviderRequiredDocument" d
+    WHERE (d."ProviderRequiredDocumentID" = ANY ("linked")) = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ProviderRequiredDocument"
+$$;
+
+-- ScheduleNOACertificateRepository.RequiredDocuments: those of the certificate (tlnkProviderNOARequiredDocument).
+CREATE OR REPLACE FUNCTION "ScheduleProviderRequestDocumentation_RequiredDocuments"("criCertificateID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ProviderRequiredDocumentChoice"(ARRAY(SELECT l."ProviderRequiredDocumentID" FROM "tlnkProviderNOARequiredDocument" l
+                                                          WHERE l."CertificateID" = "criCertificateID"), "criAssigned")
+$$;
+
+-- ProviderRequestForDocumentationRepository.RequiredDocuments: those of the request (tlnkProviderRequestDocumentationDetail).
+CREATE OR REPLACE FUNCTION "ProviderRequestForDocumentation_RequiredDocumentList"("criProviderRequestForDocumentationID" integer DEFAULT NULL,
+    "criAssigned" smallint DEFAULT NULL)
+RETURNS TABLE ("ProviderRequiredDocumentID" integer, "ProviderRequiredDocumentCode" text, "ProviderRequiredDocument" text, "PortalCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "ProviderRequiredDocumentChoice"(ARRAY(SELECT l."ProviderRequiredDocumentID" FROM "tlnkProviderRequestDocumentationDetail" l
+                                                          WHERE l."ProviderRequestDocumentationID" = "criProviderRequestForDocumentationID"), "criAssigned")
+$$;
+
+-- ProviderLogNotesRepository.List (listed for utilities; the provider's log-notes tab needs it): the provider's log
+-- notes whose text holds criquery (all for an empty query), newest first.
+CREATE OR REPLACE FUNCTION "Provider_subLogNotes"("criProviderID" integer DEFAULT NULL, "criquery" text DEFAULT NULL)
+RETURNS SETOF "tlnkProviderLog"
+LANGUAGE sql STABLE AS $$
+    SELECT l.* FROM "tlnkProviderLog" l
+    WHERE l."ProviderID" = "criProviderID" AND (coalesce("criquery", '') = '' OR l."LogNotes" ILIKE '%' || "criquery" || '%')
+    ORDER BY l."LogDate" DESC NULLS LAST, l."ProviderLogID" DESC
+$$;
+
+-- ChildSpecialNeedRepository.SetSpecialNeeds (listed for utilities; adding a special need runs it): each schedule
+-- of the child takes the special-needs RMR multiplier when a special need of the child overlaps its dates.
+CREATE OR REPLACE FUNCTION "SetSpecialNeedsRMRCheckBoxes"("criChildID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tblSchedule" s SET "SpecialNeedsRMRMultiplier" = EXISTS (
+        SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = s."ChildID"
+          AND coalesce(n."StartDate", '-infinity') <= coalesce(s."StopDate", 'infinity')
+          AND coalesce(n."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'))
+    WHERE s."ChildID" = "criChildID"
 $$;
