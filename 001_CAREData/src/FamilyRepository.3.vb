@@ -251,7 +251,7 @@ Partial Public Class FamilyRepository
         Dim repResult As FamilyCompliance
 
         ' Returns Nothing when no compliance record has this ID.
-        repResult = (From fc In Entities.FamilyCompliances.Include("FamilyComplianceTasks.ComplianceTask").Include("Specialist").Include("FamilyComplianceTask")
+        repResult = (From fc In Entities.FamilyCompliances.Include("FamilyComplianceTasks.ComplianceTask").Include("Specialist").Include("FamilyComplianceTasks")
                      Where fc.ID = ID).FirstOrDefault
         Return repResult
     End Function

@@ -247,4 +247,59 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""" & worker & """", page)
         Assert.Contains("value=""5551234567""", page)
     End Sub
+
+    ''' <summary>A compliance with its chosen task and a review reminder, added from the compliance Add page: listed on the
+    ''' family's compliance tab, the task marked complete (today), the due date changed, and both deleted.</summary>
+    <Fact>
+    Public Sub ComplianceWithTasksAndReminderIsAddedCompletedAndDeleted()
+        Dim id = AddFamily("Cmp" & TestData.UniqueText())
+        Dim taskName = "Task " & TestData.UniqueText()
+        Dim task = CInt(Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('" & taskName & "', true, false, false) RETURNING ""ComplianceTaskID"""))
+        Dim path = "/CaseManagement/Family/" & id & "/Compliance/"
+        Assert.Contains("name=""AllowedFamilyCompliances"" value=""" & task & """", Site.GetPage(path & "Add"))
+        Site.Post(path & "Create", "DueDate", "05/01/2026", "SpecialistID", "", "AllowedFamilyCompliances", task.ToString(), task.ToString(), "pay stubs")
+        Dim memo = "Review " & TestData.UniqueText()
+        Site.Post(path & "CreateReminder", "ReviewDate", "06/01/2026", "ReviewMemo", memo, "CompletionDate", "", "SpecialistID", "")
+        Dim tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
+        Assert.Contains(taskName, tab)
+        Assert.Contains(memo, tab)
+
+        Dim complianceID = CInt(Sql("SELECT ""FamilyComplianceID"" FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = " & id))
+        Dim taskID = CInt(Sql("SELECT ""FamilyComplianceTaskID"" FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID))
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", Site.Post("/CaseManagement/Family/" & id & "/Reminders/" & complianceID & "/Tasks/MarkComplete?familyComplianceTaskID=" & taskID))
+        Assert.Contains("value=""05/15/2026""", Site.Post(path & "Update?ID=" & complianceID, "DueDate", "05/15/2026", "SpecialistID", ""))
+        Assert.Contains("(done " & Date.Today.ToShortDateString() & ")", Site.GetPage("/CaseManagement/Family/Compliance/" & id))
+
+        Assert.Equal("Done" & id, Site.Post(path & "Delete?ID=" & complianceID))
+        Dim reminderID = Sql("SELECT ""FamilyReviewID"" FROM ""tlnkFamilyReviewDate"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Equal("Done" & id, Site.Post(path & "DeleteReminder?ID=" & reminderID))
+        tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
+        Assert.DoesNotContain(taskName, tab)
+        Assert.DoesNotContain(memo, tab)
+    End Sub
+
+    ''' <summary>A service need from its own form: Employment posted as 1 with a contact and a week schedule of one day
+    ''' line; changed to a school need, then deleted.</summary>
+    <Fact>
+    Public Sub ServiceNeedIsSavedWithItsContactAndSchedule()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING;
+             INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID"""))
+        Dim id = AddFamily("Need" & TestData.UniqueText())
+        Assert.Contains("name=""Employment"" value=""1""", Site.GetPage("/CaseManagement/FamilyServiceNeed/Add?parentId=" & id))
+        Dim name = "Acme " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name,
+                      "ContactRowCount", "1", "ContactName1", "Boss Bob", "ContactTypeID1", "1", "PhoneNumber1", "5551112222", "HasSchedule", "1", "EffectiveDate", "01/05/2026",
+                      "WeeklyHoursTotal", "40", "RowCount", "1", "Hours1", "8", "StartTime1", "08:00", "StopTime1", "16:00", "Monday1", "true"}
+        Assert.Contains("The need status record was successfully created.", Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, fields))
+        Dim needID = CInt(Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id & " AND ""Employment"" AND NOT ""School"""))
+        Assert.Equal("Boss Bob", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
+        Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
+        Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+
+        Site.Post("/CaseManagement/FamilyServiceNeed/Update/" & needID & "?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name)
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeed"" WHERE ""FamilyServiceNeedID"" = " & needID & " AND ""School"" AND NOT ""Employment""")))
+        Site.Post("/CaseManagement/FamilyServiceNeed/Delete/" & needID & "?parentId=" & id)
+        Assert.DoesNotContain(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+    End Sub
 End Class

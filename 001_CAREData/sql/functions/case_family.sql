@@ -522,3 +522,16 @@ RETURNS TABLE ("Line" text) LANGUAGE sql STABLE AS $$
     SELECT x.line FROM (SELECT l."FamilyID", l.kind, l.seq, l.concat_ws AS line FROM lines l) x ORDER BY x."FamilyID", x.kind, x.seq
 $$;
 RESET check_function_bodies;
+
+-- ValidateFamilyLockBy8501 (every service need save runs it): whether the need's date named by criCalledField
+-- (ServiceStartDate or ServiceStopDate) is clear of the family's 8501 lock, the latest effective date in
+-- tblFENVARIO8501Queue; the lock date is the ErrorMessage.
+CREATE OR REPLACE FUNCTION "sfrmFamilyServiceNeed_ValidateFamilyLock"("criFamilyServiceNeedID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criCalledField" text DEFAULT NULL, "criIsNew" boolean DEFAULT NULL)
+RETURNS TABLE ("IsValid" boolean, "ErrorMessage" text)
+LANGUAGE sql STABLE AS $$
+    SELECT l.lockdate IS NULL OR coalesce(CASE WHEN "criCalledField" LIKE '%Start%' THEN "criStartDate" ELSE "criStopDate" END, 'infinity') >= l.lockdate,
+           to_char(l.lockdate, 'FMMM/FMDD/YYYY')
+    FROM (SELECT max(q."EffectiveDate") AS lockdate FROM "tblFENVARIO8501Queue" q WHERE q."FamilyID" = "criFamilyID") l
+$$;

@@ -144,7 +144,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             ' Only these fields are bound from the form, so a posted Family or ID cannot overwrite
             ' the values set above.
-            TryUpdateModel(_FamilyReminder, New String() {"ReviewDate", "Memo", "CompletionDate", "SpecialistID"}, FamilyReminderData.ToValueProvider)
+            TryUpdateModel(_FamilyReminder, New String() {"ReviewDate", "ReviewMemo", "CompletionDate", "SpecialistID"}, FamilyReminderData.ToValueProvider)
 
             Try
                 Dim _CAREEntities = _FamilyRepository.Entities

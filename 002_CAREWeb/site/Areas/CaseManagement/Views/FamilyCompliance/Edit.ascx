@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyCompliance)" %>
+<% Html.RenderPartial("Show", Model) %>

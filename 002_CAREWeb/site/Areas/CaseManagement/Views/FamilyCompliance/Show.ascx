@@ -1,0 +1,17 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyCompliance)" %>
+<%-- A compliance (FamilyComplianceController.Show/Edit, and Update's answer): due date and specialist posted to Update,
+     its tasks with links to their own edit forms. --%>
+<% Html.RenderPartial("_ValidationErrors") %>
+<form method="post" action="<%= Url.Action("Update", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = Model.ID}) %>">
+    <p><label for="DueDate">Due date</label> <%= Html.TextBox("DueDate", Model.DueDate.ToShortDateString()) %></p>
+    <p><label for="SpecialistID">Specialist</label> <%= Html.DropDownList("SpecialistID", New SelectList(DirectCast(If(ViewData("Specialists"), New SelectList(New CAREData.Specialist() {})), SelectList).Items, "ID", "Name", Model.SpecialistID), "") %></p>
+    <input type="submit" value="Save" />
+</form>
+<table>
+    <tr><th>Task</th><th>Memo</th><th>Completed</th><th></th></tr>
+    <% For Each task In Model.FamilyComplianceTasks %>
+    <tr><td><%= Html.Encode(task.ComplianceTask.Name) %></td><td><%= Html.Encode(task.Memo) %></td>
+        <td><%= If(task.CompletionDate.HasValue, task.CompletionDate.Value.ToShortDateString(), "") %></td>
+        <td><a href="<%= Url.Action("EditComplianceTask", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .familyComplianceTaskID = task.ID}) %>">Edit</a></td></tr>
+    <% Next %>
+</table>

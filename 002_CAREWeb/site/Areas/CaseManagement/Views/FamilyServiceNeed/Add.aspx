@@ -1,0 +1,6 @@
+<%@ Page Title="Service need" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.FamilyServiceNeed)" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Add service need</h2>
+    <% Html.RenderPartial("_NeedForm", Model) %>
+    <% Html.RenderPartial("_BackLink") %>
+</asp:Content>

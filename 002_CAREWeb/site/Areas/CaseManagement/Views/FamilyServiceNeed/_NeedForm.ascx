@@ -1,0 +1,39 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyServiceNeed)" %>
+<%-- A family service need (FamilyServiceNeedController.Create/Update): the bound fields, School and Employment as 1
+     when checked, a new contact line (ContactName1 ...) and, on add, the first week schedule with one day line. --%>
+<% Dim adding = Model.ID = 0
+   Dim d = Function(v As Date?) If(v.HasValue, v.Value.ToShortDateString(), "") %>
+<% Html.RenderPartial("_ValidationErrors") %>
+<form method="post" action="<%= Url.Action(If(adding, "Create", "Update"), New With {.id = If(adding, Nothing, CType(Model.ID, Object)), .parentId = ViewData("parentId")}) %>">
+    <input type="hidden" name="FamilyID" value="<%= If(adding, ViewData("parentId"), Model.FamilyID) %>" />
+    <p><label for="NeedStatusID">Need</label> <select id="NeedStatusID" name="NeedStatusID"><%= CStr(ViewData("NeedList")).Replace("value=""" & Model.NeedStatusID & """", "selected=""selected"" value=""" & Model.NeedStatusID & """") %></select></p>
+    <p><label><input type="checkbox" name="Employment" value="1" <%= If(Model.Employment, "checked=""checked""", "") %> /> Employment</label>
+       <label><input type="checkbox" name="School" value="1" <%= If(Model.School, "checked=""checked""", "") %> /> School</label></p>
+    <p><label for="FamilyMemberID">Family member</label> <%= Html.DropDownList("FamilyMemberID", New SelectList(DirectCast(ViewData("ParentList"), IEnumerable), "ID", "Name", Model.FamilyMemberID)) %></p>
+    <p><label for="IndustryTypeID">Industry</label> <%= Html.DropDownList("IndustryTypeID", New SelectList(DirectCast(ViewData("IndustryType"), IEnumerable), "Key", "Value", Model.IndustryTypeID)) %></p>
+    <p><label for="ServiceStartDate">Start date</label> <%= Html.TextBox("ServiceStartDate", d(Model.ServiceStartDate)) %>
+       <label for="ServiceStopDate">Stop date</label> <%= Html.TextBox("ServiceStopDate", d(Model.ServiceStopDate)) %></p>
+    <p><label for="Name">Name</label> <%= Html.TextBox("Name", Model.Name) %></p>
+    <p><label for="Address1">Address</label> <%= Html.TextBox("Address1", Model.Address1) %> <%= Html.TextBox("Address2", Model.Address2) %>
+       <%= Html.TextBox("City", Model.City) %> <%= Html.TextBox("State", Model.State) %> <%= Html.TextBox("ZipCode", Model.ZipCode) %></p>
+    <p><label for="GradesReceived">Grades received</label> <%= Html.TextBox("GradesReceived", d(Model.GradesReceived)) %></p>
+    <p><label for="Notes">Notes</label> <%= Html.TextArea("Notes", Model.Notes) %></p>
+    <h4>Contacts</h4>
+    <% For Each c As CAREData.FamilyServiceNeedContact In If(ViewData("Contacts"), New List(Of CAREData.FamilyServiceNeedContact)) %>
+    <p><%= Html.Encode(c.ContactName) %> <%= Html.Encode(c.PhoneNumber) %> <%= Html.Encode(c.Extension) %></p>
+    <% Next %>
+    <p><input type="hidden" name="ContactRowCount" value="1" />New contact: <input type="text" name="ContactName1" />
+       type ID <input type="text" name="ContactTypeID1" />
+       phone <input type="text" name="PhoneNumber1" /> ext. <input type="text" name="Extension1" /></p>
+    <% If adding Then %>
+    <h4>Schedule</h4>
+    <p><label><input type="checkbox" name="HasSchedule" value="1" /> Add a schedule</label> effective <input type="text" name="EffectiveDate" />
+       weekly hours <input type="text" name="WeeklyHoursTotal" /> memo <input type="text" name="Memo" /><input type="hidden" name="RowCount" value="1" /></p>
+    <p>Day line: hours <input type="text" name="Hours1" /> from <input type="text" name="StartTime1" /> to <input type="text" name="StopTime1" />
+       <% For Each dayName In {"Variable", "Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday"} %>
+       <label><input type="checkbox" name="<%= dayName %>1" value="true" /> <%= dayName %></label>
+       <% Next %>
+       travel <input type="text" name="StartTravelTime1" /> / <input type="text" name="EndTravelTime1" /></p>
+    <% End If %>
+    <input type="submit" value="Save" />
+</form>
