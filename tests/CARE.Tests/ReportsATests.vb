@@ -13,12 +13,9 @@ Public Class ReportsATests
     Private ReadOnly Site As SiteFixture
     Private ReadOnly T As String = "R" & Guid.NewGuid().ToString("N").Substring(0, 7)
     Private ReadOnly Prov, Fam, Kid, Sch, Prog, Ctl As Integer
-    ''' <summary>The administrator signed in for these tests alone, whatever the other screen tests do to theirs.</summary>
-    Private ReadOnly Session As New Net.CookieContainer
 
     Public Sub New(site As SiteFixture)
         Me.Site = site
-        site.Fetch(Session, "/Authentication/Login", SiteFixture.SignInForm(site.Fetch(Session, "/Authentication/Login", Nothing), SiteFixture.AdminPassword))
         Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", T))
         Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
         Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
@@ -43,11 +40,11 @@ Public Class ReportsATests
     ''' <summary>Posts a report form; the file's text.</summary>
     Private Function Report(path As String, ParamArray fields As String()) As String
         Page(path.Substring(0, path.LastIndexOf("/"c)))
-        Return Encoding.UTF8.GetString(Site.FetchBytes(Session, path, SiteFixture.Form(fields)))
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
     End Function
 
     Private Function Page(path As String) As String
-        Return Site.Fetch(Session, path, Nothing)
+        Return Site.Fetch(Site.Cookies, path, Nothing)
     End Function
 
     Private Shared Sub AssertPdf(file As String, ParamArray texts As String())
@@ -191,10 +188,10 @@ Public Class ReportsATests
     Public Sub J119_J120_CCB18DetailAndCD9400()
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
         ' The CCB-18 form itself shows the comments of the division's saved header (its layout binds no other column).
-        Site.Fetch(Session, "/Reports/CCB18Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T))
+        Site.Fetch(Site.Cookies, "/Reports/CCB18Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T))
         AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026"), "Comment " & T)
         ' The division's header (agency name) saved on its screen heads the CD-9400.
-        Site.Fetch(Session, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
+        Site.Fetch(Site.Cookies, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
                   "Kim Kid" & T, "8", "@", "A", "Agency " & T)
     End Sub
