@@ -6,7 +6,7 @@
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
 -- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for size 3 (free under 4000,
 -- reduced to 4999.99, base above), the family's
--- income (size 3, 4321 from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
+-- income (size 3, 4321 of wages from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -63,6 +63,11 @@ BEGIN
     INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size",
         "IncomeTotal", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian")
     VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), fam, 1, '2026-01-05', '2026-02-01', 3, 4321, 1, false, false, false);
+    INSERT INTO "tlkpIncomeSource" ("IncomeSourceID", "IncomeSource", "IncomeSourceCode", "ApplyToSubsidy", "ApplyToFoodProgram")
+    VALUES ((SELECT coalesce(max("IncomeSourceID"), 0) + 1 FROM "tlkpIncomeSource"), 'Wages __T__', 'W', true, true);
+    INSERT INTO "tlnkFamilyIncome" ("FamilyIncomeID", "IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberID")
+    VALUES ((SELECT coalesce(max("FamilyIncomeID"), 0) + 1 FROM "tlnkFamilyIncome"), (SELECT max("IncomeFeeID") FROM "tblFamilyIncomeFeeHistory"),
+        (SELECT max("IncomeSourceID") FROM "tlkpIncomeSource"), 4321, 1);
     INSERT INTO "tsysFamilyFee" ("FamilyFeeID", "FamilySize", "FamilyIncome", "EffectiveDate", "Percentile", "FTFee", "PTFee")
     SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 3, 4000, '2025-07-01', 0, 12.34, 6.17
     WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 3 AND "FamilyIncome" = 4000);

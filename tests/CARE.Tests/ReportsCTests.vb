@@ -230,4 +230,14 @@ Public Class ReportsCTests
         Assert.Contains(String.Format(name, T), file)
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
+    <Fact>
+    Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
+        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
+                  "ZipCode", "95000", "PhoneNumber", "5305551212")
+        Assert.Contains("value=""Center " & T & """", Site.GetPage("/Reports/FoodProgramApplicationReport/ModifyHeader/" & division))
+        ' A child row and a parent row with the month's 4321 of wages; size 3 at 4321 is in the reduced band.
+        Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
+                     "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
+    End Sub
 End Class

@@ -1125,3 +1125,69 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criBalanceType", 0) <> 1 OR f.bal > 0) AND (coalesce("criBalanceType", 0) <> 2 OR f.bal < 0)
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", l.d, l."LedgerID"
 $$;
+
+-- Food program applications as of the effective date: for each family with a child scheduled then (at the provider
+-- and classroom asked for), one row a child (DetailType 1: name, foster) and one a parent (DetailType 2: name and the
+-- monthly income of the family's latest income record by then, by source: wages, child support, social security,
+-- other), with the household size and income and the food program band they fall in (tlkpFoodProgramEligibility:
+-- Free, Reduced, else Ineligible). ExcludeNoIncomeFamilies leaves out families with no income.
+CREATE OR REPLACE FUNCTION "srptFoodProgramApplication"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criChildID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+    "criExcludeNoIncomeFamilies" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "ReportYear" integer, "Spanish" boolean, "PrimarySSN" text, "PrimaryHomePhone" text, "WorkPhone" text,
+               "FoodProgramCaseNumber" text, "CalWORKsID" text, "FDPIRID" text, "HouseHoldSize" integer, "FoodProgramSize" integer,
+               "TotalHouseHoldIncome" numeric, "WaiveFoodProgramEligibility" integer, "FoodProgramFree" integer, "FoodProgramReduced" integer,
+               "FoodProgramIneligible" integer, "HasFosterChild" integer, "AllFosterChild" integer, "DetailType" integer, "ChildID" integer,
+               "MemberFirstName" text, "MemberLastName" text, "MemberMiddleInitial" text, "MemberName" text, "FosterChild" integer, "FosterChildNo" integer,
+               "WorkerIncome" numeric, "ChildSupportIncome" numeric, "SSIncome" numeric, "OtherIncome" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH kids AS (
+        SELECT DISTINCT c.* FROM "tblChild" c
+        JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+            AND s."StartDate" <= coalesce("criEffectiveDate", current_date) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date)
+        WHERE c."TermDate" IS NULL AND NOT coalesce(c."ExcludeFromFoodProgram", false)
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")),
+    fam AS (
+        SELECT f.*, h."IncomeFeeID", coalesce(h."FoodProgramSize", h."Size")::int sz, coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) inc,
+               coalesce(h."WaiveFoodProgramEligibility", false) waive,
+               (SELECT trim(st."FoodProgramEligibilityStatusCode") FROM "tlkpFoodProgramEligibility" x
+                JOIN "tlkpFoodProgramEligibilityStatus" st ON st."FoodProgramEligibilityStatusID" = x."FoodProgramEligibilityStatusID"
+                WHERE x."FamilySize" = coalesce(h."FoodProgramSize", h."Size") AND x."EffectiveDate" <= coalesce("criEffectiveDate", current_date)
+                  AND coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) BETWEEN x."IncomeStart" AND coalesce(x."IncomeStop", 'infinity')
+                ORDER BY x."EffectiveDate" DESC LIMIT 1) band,
+               (SELECT bool_or(coalesce(k."FosterChild", false)) FROM kids k WHERE k."FamilyID" = f."FamilyID") anyfoster,
+               (SELECT bool_and(coalesce(k."FosterChild", false)) FROM kids k WHERE k."FamilyID" = f."FamilyID") allfoster
+        FROM "tblFamily" f
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID"
+                           AND x."EffectiveDate" <= coalesce("criEffectiveDate", current_date) ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+        WHERE EXISTS (SELECT 1 FROM kids k WHERE k."FamilyID" = f."FamilyID") AND NOT coalesce(f."ExcludeFromFoodProgram", false)
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (NOT coalesce("criExcludeNoIncomeFamilies", false) OR coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) > 0)),
+    inc AS (
+        SELECT i."IncomeFeeID", coalesce(i."FamilyMemberID", 1) m,
+               sum(i."IncomeAmount") FILTER (WHERE s."IncomeSource" ~* 'wage|salary|work|employ') w,
+               sum(i."IncomeAmount") FILTER (WHERE s."IncomeSource" ~* 'support') cs,
+               sum(i."IncomeAmount") FILTER (WHERE s."IncomeSource" ~* 'social|ssi') ss,
+               sum(i."IncomeAmount") FILTER (WHERE NOT coalesce(s."IncomeSource", '') ~* 'wage|salary|work|employ|support|social|ssi') o
+        FROM "tlnkFamilyIncome" i LEFT JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID" GROUP BY 1, 2),
+    members AS (
+        SELECT k."FamilyID", 1 dt, k."ChildID", k."FirstName" fn, k."LastName" ln, left(k."MiddleName", 1) mi, coalesce(k."FosterChild", false) foster,
+               NULL::numeric w, NULL::numeric cs, NULL::numeric ss, NULL::numeric o
+        FROM kids k
+        UNION ALL
+        SELECT f."FamilyID", 2, NULL, p.fn, p.ln, p.mi, false, i.w, i.cs, i.ss, i.o
+        FROM fam f
+        CROSS JOIN LATERAL (VALUES (1, f."PrimaryFirstName", f."PrimaryLastName", left(f."PrimaryMiddleName", 1)),
+                                   (2, f."SecondaryFirstName", f."SecondaryLastName", NULL)) p(m, fn, ln, mi)
+        LEFT JOIN inc i ON i."IncomeFeeID" = f."IncomeFeeID" AND i.m = p.m
+        WHERE p.fn IS NOT NULL)
+    SELECT f."FamilyID", extract(year FROM coalesce("criEffectiveDate", current_date))::int, coalesce(f."Spanish", false), f."PrimarySSN", f."PrimaryHomePhone",
+           f."PrimaryWorkPhone", f."FoodProgramCaseNumber", f."CalWORKsID", f."FDPIRID", f.sz, f.sz, f.inc, f.waive::int,
+           (f.band = 'F')::int, (f.band = 'R')::int, (coalesce(f.band, '') NOT IN ('F', 'R'))::int, coalesce(f.anyfoster, false)::int,
+           coalesce(f.allfoster, false)::int,
+           m.dt, m."ChildID", m.fn, m.ln, m.mi, trim(m.fn || ' ' || coalesce(m.mi || '. ', '') || m.ln),
+           m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o
+    FROM fam f JOIN members m ON m."FamilyID" = f."FamilyID"
+    ORDER BY f."PrimaryLastName", f."FamilyID", m.dt, m.ln, m.fn
+$$;
