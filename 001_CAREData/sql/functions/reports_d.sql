@@ -1067,3 +1067,522 @@ LANGUAGE sql STABLE AS $$
     FROM "srptPreVoucher"("criUserID" => coalesce("criUserID", -1)) x
     JOIN "tblChild" c ON c."ChildID" = x."ChildID"
 $$;
+
+-- The agency's logo and the invoice signature (none when no image is stored).
+CREATE OR REPLACE FUNCTION "srptAgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
+$$;
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCareInvoice_Signature"() RETURNS TABLE ("Signature1" bytea) LANGUAGE sql STABLE AS $$
+    SELECT i."Signature1" FROM "tblAgencyImage" i WHERE i."Signature1" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
+$$;
+
+-- The vouchered payments (tblAPLedger, not void) that the payment invoice / voucher criteria select: voucher dates,
+-- service dates, the family's specialist, method of payment (1 check, 2 direct deposit), division, provider types (a
+-- comma list), provider, program group, program and user; each with the family fee charged for its child's month
+-- of care (A/R fees, transaction code F), the care category of its provider (ProviderCategory 1 center based,
+-- 2 family child care, else exempt) and its technician.
+CREATE OR REPLACE FUNCTION "rptdVouchers"(s timestamp, e timestamp, ss timestamp, se timestamp, spec double precision, method double precision,
+    div double precision, types text, prov double precision, pg double precision, prog double precision, usr double precision)
+RETURNS TABLE (l "tblAPLedger", "Fee" numeric, "Category" text, "Technician" text, "MethodOfPayment" text, "SpecialistID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT l, round(coalesce((SELECT sum(a."Total") FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
+                        WHERE t."TransactionTypeCode" = 'F' AND NOT a."Void" AND a."ChildID" = l."ChildID" AND a."ProgramID" = l."ProgramID"
+                          AND date_trunc('month', a."StartDate") = date_trunc('month', l."StartDate")), 0)
+                 / count(*) OVER (PARTITION BY l."ChildID", l."ProgramID", date_trunc('month', l."StartDate")), 4),
+           CASE p."ProviderCategory" WHEN 1 THEN 'CenterBased' WHEN 2 THEN 'FamilyCare' ELSE 'Exempt' END,
+           (SELECT u."FirstName" || ' ' || u."LastName" FROM "tlkpUser" u WHERE u."UserID" = p."PaymentTechnician"),
+           CASE WHEN l."DirectDepositExport" OR coalesce(p."DirectDeposit", false) THEN 'Direct Deposit' ELSE 'Check' END, fs."SpecialistID"
+    FROM "tblAPLedger" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN LATERAL (SELECT x."SpecialistID" FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = l."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) fs ON true
+    WHERE NOT l."Void" AND l."LedgerDate"::date BETWEEN coalesce(s, '-infinity') AND coalesce(e, 'infinity')
+      AND (ss IS NULL OR l."StopDate" >= ss) AND (se IS NULL OR l."StartDate" <= se)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = l."FamilyID" AND x."SpecialistID" = spec))
+      AND (coalesce(method, 0) NOT IN (1, 2) OR (l."DirectDepositExport" OR coalesce(p."DirectDeposit", false)) = (method = 2))
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(types, '') = '' OR p."ProviderTypeID"::text = ANY (string_to_array(replace(types, ' ', ''), ',')))
+      AND (coalesce(prov, 0) = 0 OR l."ProviderID" = prov)
+      AND (coalesce(pg, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = l."ProgramID" AND g."ProgramGroupID" = pg))
+      AND (coalesce(prog, 0) = 0 OR l."ProgramID" = prog)
+      AND (coalesce(usr, 0) = 0 OR l."UserID" = usr)
+$$;
+
+-- The payment invoice / voucher layouts over those payments: Subtotal is the cost of care, Fees the family fees
+-- taken off it, Total what was paid (Subtotal = Total + Fees); the voucher month is the month of the voucher date.
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_PayVoucher"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderAPID" text, "ProviderTypeAndID" text,
+               "PaymentMethod" text, "VoucherMonthYear" text, "Line" bigint, "Resource" text, "Amount" numeric, "ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT (x.l)."ProviderID" prov, (x.l)."ProgramID" prog, date_trunc('month', (x.l)."LedgerDate") m, x."MethodOfPayment", (x.l)."Total" t
+               FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", p."ProviderID", p."ProviderName", coalesce(p."PayeeName", p."ProviderName"), p."ProviderAPID",
+           concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"), to_char(v.m, 'FMMonth YYYY'),
+           row_number() OVER (PARTITION BY p."ProviderID", v.m ORDER BY pr."ProgramName"), coalesce(pr."GLNumber", pr."ProgramName"), sum(v.t),
+           (SELECT count(DISTINCT y.prov) FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = v.prog
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", p."ProviderID", p."ProviderName", p."PayeeName", p."ProviderAPID", pt."ProviderType", v.m, pr."ProgramName", pr."GLNumber"
+    ORDER BY p."ProviderName", v.m, 9
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentList"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("VoucherMonthYear" text, "ProviderID" integer, "ProviderName" text, "MethodOfPayment" text, "Technician" text, "FamilyID" integer,
+               "FamilyName" text, "SpecialistID" integer, "ChildID" integer, "ChildName" text, "ProgramCode" text, "Hours" numeric,
+               "Subtotal" numeric, "Fees" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(date_trunc('month', (x.l)."LedgerDate"), 'FMMonth YYYY'), p."ProviderID", p."ProviderName", x."MethodOfPayment", x."Technician",
+           f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", x."SpecialistID", c."ChildID", c."LastName" || ', ' || c."FirstName",
+           pr."ProgramCode", sum((x.l)."Units"), sum((x.l)."Total") + sum(x."Fee"), sum(x."Fee"), sum((x.l)."Total")
+    FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x
+    JOIN "tblProvider" p ON p."ProviderID" = (x.l)."ProviderID"
+    JOIN "tblChild" c ON c."ChildID" = (x.l)."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
+    GROUP BY 1, date_trunc('month', (x.l)."LedgerDate"), p."ProviderID", p."ProviderName", x."MethodOfPayment", x."Technician", f."FamilyID",
+             f."PrimaryLastName", f."PrimaryFirstName", x."SpecialistID", c."ChildID", c."LastName", c."FirstName", pr."ProgramCode"
+    ORDER BY date_trunc('month', (x.l)."LedgerDate"), p."ProviderName", 7, 10
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentStatement"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "MailAddress1" text, "MailAgencyCSZ" text, "AgencyPhone" text, "ProviderID" integer, "ProviderName" text,
+               "PayeeName" text, "Address1" text, "City" text, "State" text, "ZipCode" text, "ProviderTypeAndID" text, "ProviderAPID" text,
+               "VoucherMonthYear" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text, "Total" numeric,
+               "FamilyTotal" numeric, "FamilyFees" numeric, "Subtotal" numeric, "Fees" numeric, "GrandTotal" numeric,
+               "GrandTotal_ChildCount" bigint, "GrandTotal_FamilyCount" bigint, "GrandTotal_ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT (x.l)."ProviderID" prov, (x.l)."FamilyID" fam, (x.l)."ChildID" kid, date_trunc('month', (x.l)."LedgerDate") m,
+                      sum((x.l)."Total") t, sum(x."Fee") fee
+               FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x GROUP BY 1, 2, 3, 4)
+    SELECT a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", p."ProviderID", p."ProviderName",
+           coalesce(p."PayeeName", p."ProviderName"), p."Address1", p."City", p."State", p."ZipCode", concat_ws(' - ', pt."ProviderType", p."ProviderID"::text),
+           p."ProviderAPID", to_char(v.m, 'FMMonth YYYY'), f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID",
+           c."LastName" || ', ' || c."FirstName", v.t, sum(v.t) OVER (PARTITION BY v.prov, v.m, v.fam), sum(v.fee) OVER (PARTITION BY v.prov, v.m, v.fam),
+           sum(v.t + v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.t) OVER (PARTITION BY v.prov, v.m),
+           (SELECT count(DISTINCT y.kid) FROM v y WHERE y.prov = v.prov AND y.m = v.m), (SELECT count(DISTINCT y.fam) FROM v y WHERE y.prov = v.prov AND y.m = v.m),
+           (SELECT count(DISTINCT y.prov) FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
+    JOIN "tblFamily" f ON f."FamilyID" = v.fam JOIN "tblChild" c ON c."ChildID" = v.kid
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY p."ProviderName", v.m, 16, 18
+$$;
+
+-- Monthly amount paid: by technician and voucher month, the families, children, costs, fees and payments of each care
+-- category; Expected the schedules in force in the month, Received those paid, Late those paid after the month
+-- that follows the month of care.
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_MonthlyAmountPaid"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "AgencyPhone" text, "AgencyFax" text, "AgencyWebsite" text, "MailAddress1" text, "MailAgencyCSZ" text,
+               "VoucherMonthYear" text, "Technician" text, "SpecialistID" integer, "ProgramCode" text, "MethodOfPayment" text,
+               "Expected" bigint, "Received" bigint, "Late" bigint, "CenterBasedFamilyCount" bigint, "CenterBasedChildCount" bigint,
+               "CenterBasedSubTotal" numeric, "CenterBasedFee" numeric, "CenterBasedTotal" numeric, "FamilyCareFamilyCount" bigint,
+               "FamilyCareChildCount" bigint, "FamilyCareSubTotal" numeric, "FamilyCareFee" numeric, "FamilyCareTotal" numeric,
+               "ExemptFamilyCount" bigint, "ExemptChildCount" bigint, "ExemptSubTotal" numeric, "ExemptFee" numeric, "ExemptTotal" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT x.*, date_trunc('month', (x.l)."LedgerDate") m FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", a."Phone", a."FaxNumber", a."Website", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
+           to_char(v.m, 'FMMonth YYYY'), v."Technician", min(v."SpecialistID"), min(pr."ProgramCode"), min(v."MethodOfPayment"),
+           (SELECT count(*) FROM "tblSchedule" sc WHERE sc."StartDate" < v.m AND coalesce(sc."StopDate", 'infinity') >= v.m - interval '1 month'
+              AND sc."ScheduleID" IN (SELECT (y.l)."ScheduleID" FROM v y)),
+           count(DISTINCT (v.l)."ScheduleID"),
+           count(DISTINCT (v.l)."ScheduleID") FILTER (WHERE (v.l)."LedgerDate" >= date_trunc('month', (v.l)."StartDate") + interval '2 months'),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'CenterBased'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'CenterBased'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'CenterBased'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'CenterBased'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'CenterBased'), 0),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'FamilyCare'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'FamilyCare'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'FamilyCare'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'FamilyCare'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'FamilyCare'), 0),
+           count(DISTINCT (v.l)."FamilyID") FILTER (WHERE v."Category" = 'Exempt'), count(DISTINCT (v.l)."ChildID") FILTER (WHERE v."Category" = 'Exempt'),
+           coalesce(sum((v.l)."Total" + v."Fee") FILTER (WHERE v."Category" = 'Exempt'), 0), coalesce(sum(v."Fee") FILTER (WHERE v."Category" = 'Exempt'), 0),
+           coalesce(sum((v.l)."Total") FILTER (WHERE v."Category" = 'Exempt'), 0)
+    FROM v LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (v.l)."ProgramID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", a."Phone", a."FaxNumber", a."Website", a."Address1", a."City", a."State", a."ZipCode", v.m, v."Technician"
+    ORDER BY v.m, v."Technician"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_MonthlyProgramSummary"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("VoucherMonthYear" text, "Technician" text, "ProgramID" integer, "ProgramName" text, "ChildCount" bigint, "FamilyCount" bigint,
+               "Subtotal" numeric, "Fees" numeric, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT to_char(date_trunc('month', (x.l)."LedgerDate"), 'FMMonth YYYY'), x."Technician", pr."ProgramID", pr."ProgramName",
+           count(DISTINCT (x.l)."ChildID"), count(DISTINCT (x.l)."FamilyID"), sum((x.l)."Total" + x."Fee"), sum(x."Fee"), sum((x.l)."Total")
+    FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x
+    JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
+    GROUP BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramID", pr."ProgramName"
+    ORDER BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramName"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCareInvoice"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
+    "criProviderID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criUserID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "AgencyPhone" text, "MailAddress1" text, "MailAgencyCSZ" text, "VoucherMonthYear" text, "Technician" text,
+               "ProviderID" integer, "ProviderName" text, "PayeeName" text, "TaxID" text, "ProviderAPID" text, "ProviderTypeAndID" text,
+               "PaymentMethod" text, "PaymentSource" text, "ChildCount" bigint, "Subtotal" numeric, "Fees" numeric, "Total" numeric, "ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH v AS (SELECT x.*, date_trunc('month', (x.l)."LedgerDate") m FROM "rptdVouchers"("criStartDate", "criStopDate", "criServiceStartDate", "criServiceStopDate", "criSpecialistID", "criMethodOfPayment",
+                       "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x)
+    SELECT a."AgencyName", a."Phone", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", to_char(v.m, 'FMMonth YYYY'), v."Technician",
+           p."ProviderID", p."ProviderName", coalesce(p."PayeeName", p."ProviderName"), p."TaxID", p."ProviderAPID",
+           concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"),
+           (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM v y JOIN "tblProgram" pr ON pr."ProgramID" = (y.l)."ProgramID"
+            WHERE (y.l)."ProviderID" = p."ProviderID" AND y.m = v.m),
+           count(DISTINCT (v.l)."ChildID"), sum((v.l)."Total" + v."Fee"), sum(v."Fee"), sum((v.l)."Total"), (SELECT count(DISTINCT (y.l)."ProviderID") FROM v y)
+    FROM v JOIN "tblProvider" p ON p."ProviderID" = (v.l)."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."AgencyName", a."Phone", a."Address1", a."City", a."State", a."ZipCode", v.m, v."Technician", p."ProviderID", p."ProviderName",
+             p."PayeeName", p."TaxID", p."ProviderAPID", pt."ProviderType"
+    ORDER BY v.m, p."ProviderName"
+$$;
+
+-- Nine data elements (eligibility) of a family on a date: the family, its size and monthly income (its last income
+-- record on the date); and, for its sub-reports, the children's birthdays, the schedules in force (hours a weekday,
+-- regular and vacation; rates; providers), its need statuses and the parents' employers and schools (ParentTypeID 1
+-- the primary parent, else the secondary) with their working hours.
+CREATE OR REPLACE FUNCTION "srptNineDataElements"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("PrimaryParent" text, "SecondaryParent" text, "PrimaryHomePhone" text, "SecondaryHomePhone" text, "PrimaryCellPhone" text,
+               "SecondaryCellPhone" text, "Address" text, "City" text, "State" text, "ZipCode" text, "FamilySize" integer, "FamilyIncome" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           f."PrimaryHomePhone", f."SecondaryHomePhone", f."PrimaryCellPhone", f."SecondaryCellPhone", concat_ws(' ', f."Address1", f."Address2"),
+           f."City", f."State", f."ZipCode", h."Size"::int, h."IncomeTotal"
+    FROM "tblFamily" f
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Birthday"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp) LANGUAGE sql STABLE AS $$
+    SELECT c."FirstName" || ' ' || c."LastName", c."BirthDate" FROM "tblChild" c
+    WHERE c."FamilyID" = "criFamilyID" AND (c."TermDate" IS NULL OR c."TermDate" >= coalesce("criEffectiveDate", now()))
+    ORDER BY c."BirthDate"
+$$;
+
+-- The family's schedule lines in force on the date.
+CREATE OR REPLACE FUNCTION "rptdFamilyScheduleLines"(fam double precision, d timestamp)
+RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ScheduleDetailID" integer, "Hours" numeric, "FullTimeRate" numeric,
+               "PartTimeRate" numeric, "PaymentType" text, "PaymentTypeCode" text, "RateType" text, "Variable" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."FirstName" || ' ' || c."LastName", sc."ProviderID", sd."ScheduleDetailID", sd."Hours", sd."FullTimeRate", sd."PartTimeRate",
+           pt."PaymentType", pt."PaymentTypeCode", rt."RateType", sd."Variable"
+    FROM "tblSchedule" sc
+    JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
+    JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = sc."ScheduleID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
+    WHERE c."FamilyID" = fam AND sc."StartDate" <= coalesce(d, now()) AND coalesce(sc."StopDate", 'infinity') >= coalesce(d, now())
+$$;
+
+-- The hours of a schedule line on a weekday (DayID 1 Sunday to 7 Saturday).
+CREATE OR REPLACE FUNCTION "rptdDayHours"(detail integer, hours numeric, day integer) RETURNS numeric LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" x WHERE x."ScheduleDetailID" = detail AND x."DayID" = day) THEN hours ELSE 0 END
+$$;
+
+-- Each child's scheduled hours a weekday, regular (payment type 01) and vacation (02).
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric,
+               "rFriHours" numeric, "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric,
+               "vThuHours" numeric, "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildName",
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 1)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 2)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 3)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 4)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 5)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 6)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 7)) FILTER (WHERE x."PaymentTypeCode" IS DISTINCT FROM '02'),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 1)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 2)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 3)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 4)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 5)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 6)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0),
+           coalesce(sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 7)) FILTER (WHERE x."PaymentTypeCode" = '02'), 0)
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x
+    GROUP BY x."ChildID", x."ChildName"
+    ORDER BY x."ChildName"
+$$;
+
+-- The family's need statuses in force on the date, marked by kind (working, education/training, other).
+CREATE OR REPLACE FUNCTION "srptNineDataElements_NeedStatus"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Working" boolean, "EducationTraining" boolean, "Other" boolean) LANGUAGE sql STABLE AS $$
+    SELECT coalesce(bool_or(n."NeedStatus" ILIKE '%work%' OR n."NeedStatus" ILIKE '%employ%'), false),
+           coalesce(bool_or(n."NeedStatus" ILIKE '%educat%' OR n."NeedStatus" ILIKE '%train%' OR n."NeedStatus" ILIKE '%school%'), false),
+           coalesce(bool_or(NOT (n."NeedStatus" ~* 'work|employ|educat|train|school')), false)
+    FROM "tlnkFamilyNeedStatus" s JOIN "tlkpNeedStatus" n ON n."NeedStatusID" = s."NeedStatusID"
+    WHERE s."FamilyID" = "criFamilyID" AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now())
+      AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Provider"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProviderName" text, "ProviderPhone" text, "ProviderCellPhone" text, "ProviderAddress" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderName", p."Phone", p."CellPhone", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Rates"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ChildName" text, "ProviderName" text, "PaymentType" text, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildName", p."ProviderName", x."PaymentType", x."RateType", x."FullTimeRate", x."PartTimeRate"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    ORDER BY 1, 2
+$$;
+
+CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT e."CompanyName", concat_ws(' ', e."Address1", e."Address2"), e."City", e."State", e."ZipCode" FROM "tblFamilyEmployment" e
+    WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+      AND coalesce(e."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(e."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+    UNION ALL
+    SELECT s."SchoolName", concat_ws(' ', s."Address1", s."Address2"), s."City", s."State", s."ZipCode" FROM "tblFamilySchool" s
+    WHERE s."FamilyID" = "criFamilyID" AND (s."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+      AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+$$;
+
+-- The parent's working hours: each line of each employment's last schedule on the date, with its days.
+CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Variable" boolean, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean,
+               "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT d."StartTime", d."StopTime", d."Variable",
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 1),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 2),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 3),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 4),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 5),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 6),
+           EXISTS (SELECT 1 FROM "tblFamilyEmploymentScheduleDetailDay" y WHERE y."FamilyEmploymentScheduleDetailID" = d."FamilyEmploymentScheduleDetailID" AND y."DayID" = 7)
+    FROM "tblFamilyEmployment" e
+    JOIN LATERAL (SELECT * FROM "tblFamilyEmploymentSchedule" s WHERE s."FamilyEmploymentID" = e."FamilyEmploymentID"
+                  AND s."EffectiveDate" <= coalesce("criEffectiveDate", now()) ORDER BY s."EffectiveDate" DESC LIMIT 1) s ON true
+    JOIN "tblFamilyEmploymentScheduleDetail" d ON d."FamilyEmploymentScheduleID" = s."FamilyEmploymentScheduleID"
+    WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
+    ORDER BY d."StartTime"
+$$;
+
+-- The 9600 application of a family on the effective date (its saved report's signatures when a report ID is given):
+-- the family, its last income record (income, size, fees, fee type), the agency, the parents' relationships and the
+-- application type. PrintBlank prints the basic information only (no income).
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "CaseNumber" text, "AgencyName" text, "AgencyPhone" text, "AgencyExtension" text, "FIPSCountyCode" text,
+               "State" text, "InitialServiceDate" timestamp, "SingleParent" boolean, "PrimaryParent" text, "SecondaryParent" text,
+               "RelationshipCode" text, "SecondaryRelationshipCode" text, "PrimaryHomePhone" text, "PrimaryOtherPhone" text,
+               "SecondaryHomePhone" text, "SecondaryOtherPhone" text, "Address" text, "City" text, "ZipCode" text, "ActiveInUSMilitary" boolean,
+               "ActiveInNationalGuard" boolean, "FamilyIncome" numeric, "FamilySize" integer, "FTFee" numeric, "PTFee" numeric, "RateTypeCode" text,
+               "FamilyFeeType" integer, "FTFamilyFeeProjectionMonths" integer, "PTFamilyFeeProjectionMonths" integer, "CashAidTermDate" timestamp,
+               "Stage1Date" timestamp, "Stage2Date" timestamp, "Stage3Date" timestamp, "Activity" boolean, "Diversion" boolean, "TermDate" timestamp,
+               "ApplicationType" integer, "SectionVIIEligibilityAccepted" boolean, "SectionVIIEligibilityDenied" boolean, "SignatureDate" timestamp,
+               "FamilyASignatureDate" timestamp, "FamilyBSignatureDate" timestamp, "ParentInitial" text, "Image" text, "FamilyImage" text,
+               "FamilyBImage" text, "FRPMSite" boolean, "ShowIncome" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", f."CaseNumber", a."AgencyName", a."Phone", a."Extension", a."FIPSCode", a."State", f."FirstServedDate", f."SingleParent",
+           f."PrimaryFirstName" || ' ' || f."PrimaryLastName", nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''),
+           r1."RelationshipCode", r2."RelationshipCode", f."PrimaryHomePhone", coalesce(f."PrimaryCellPhone", f."PrimaryWorkPhone"),
+           f."SecondaryHomePhone", coalesce(f."SecondaryCellPhone", f."SecondaryWorkPhone"),
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress1" ELSE f."Address1" END,
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailCity" ELSE f."City" END,
+           CASE WHEN "criPrintAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END,
+           f."PrimaryActiveUSMilitan", f."PrimaryActiveNationalGuard",
+           CASE WHEN "criPrintBlank" THEN NULL ELSE h."IncomeTotal" END, h."Size"::int, fee."FTFee", fee."PTFee", fee."RateTypeCode",
+           h."FamilyFeeType"::int, NULL::int, NULL::int, f."CashAidTermDate", f."Stage1Date", f."Stage2Date", f."Stage3Date",
+           coalesce(f."ActivityP", false), coalesce(f."DiversionP", false), f."TermDate", "criApplicationType"::int,
+           "criSectionVIIEligibilityStatus" = 1, "criSectionVIIEligibilityStatus" = 2, coalesce(r."EntryDate", "criEffectiveDate"),
+           im."ParentASignatureDate", im."ParentBSignatureDate", im."ParentInitials", im."Image", im."FamilyImage", im."ParentBSignature",
+           EXISTS (SELECT 1 FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+                   WHERE c."FamilyID" = f."FamilyID" AND p."FRPMSite"), CASE WHEN "criPrintBlank" THEN 0 ELSE 1 END
+    FROM "tblFamily" f
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpRelationship" r1 ON r1."RelationshipID" = f."PrimaryRelationshipID"
+    LEFT JOIN "tlkpRelationship" r2 ON r2."RelationshipID" = f."SecondaryRelationshipID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee", t."RateTypeCode" FROM "tsysFamilyFee" x LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = x."RateTypeID"
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0) AND x."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+    LEFT JOIN "tbl9600Report" r ON r."9600ReportID" = "cri9600ReportID"
+    LEFT JOIN LATERAL (SELECT * FROM "tbl9600ReportImage" i WHERE i."9600ReportID" = r."9600ReportID" ORDER BY i."9600ReportImageID" DESC LIMIT 1) im ON true
+    WHERE f."FamilyID" = "criFamilyID"
+$$;
+
+-- The children of the 9600: each child scheduled on the date with its schedule hours a weekday (regular, and
+-- vacation: payment type 02; the week's totals as text, empty when none), provider, program, language, ethnicity
+-- (Y or N flags) and sex.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criExcludePrivateScheduleHours" boolean DEFAULT false)
+RETURNS TABLE ("FirstName" text, "MiddleName" text, "LastName" text, "BirthDate" timestamp, "Male" boolean, "Female" boolean, "Ethnicity" text,
+               "Indian" text, "Asian" text, "Black" text, "Hawaiian" text, "Caucasian" text, "NativeLanguageCode" text, "LimitedEnglish" boolean,
+               "SpecialNeedCode" text, "ProviderName" text, "ProviderTypeCode" text, "ProgramCode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT c."FirstName", c."MiddleName", c."LastName", c."BirthDate", upper(g."GenderCode") = 'M', upper(g."GenderCode") = 'F', e."Ethnicity",
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%indian%' THEN 'Y' ELSE 'N' END, CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%asian%' THEN 'Y' ELSE 'N' END,
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%black%' THEN 'Y' ELSE 'N' END, CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%hawaiian%' THEN 'Y' ELSE 'N' END,
+           CASE WHEN coalesce(e."Ethnicity", '') ILIKE '%white%' OR e."Ethnicity" ILIKE '%caucasian%' THEN 'Y' ELSE 'N' END, nl."NativeLanguageCode",
+           coalesce(nl."NativeLanguageCode", 'EN') <> 'EN', NULL::text, p."ProviderName", pt."ProviderTypeCode",
+           (SELECT pr."ProgramCode" FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProgram" pr ON pr."ProgramID" =
+              (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd WHERE sd."ScheduleDetailID" = x."ScheduleDetailID") WHERE x."ChildID" = c."ChildID" LIMIT 1),
+           coalesce(nullif(h."rSunHours" + h."rMonHours" + h."rTueHours" + h."rWedHours" + h."rThuHours" + h."rFriHours" + h."rSatHours", 0)::text, ''),
+           coalesce(nullif(h."vSunHours" + h."vMonHours" + h."vTueHours" + h."vWedHours" + h."vThuHours" + h."vFriHours" + h."vSatHours", 0)::text, ''),
+           h."rSunHours", h."rMonHours", h."rTueHours", h."rWedHours", h."rThuHours", h."rFriHours", h."rSatHours",
+           h."vSunHours", h."vMonHours", h."vTueHours", h."vWedHours", h."vThuHours", h."vFriHours", h."vSatHours"
+    FROM "tblChild" c
+    JOIN "tblSchedule" sc ON sc."ChildID" = c."ChildID" AND sc."StartDate" <= coalesce("criEffectiveDate", now())
+         AND coalesce(sc."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
+    JOIN "tblProvider" p ON p."ProviderID" = sc."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpGender" g ON g."GenderID" = c."GenderID"
+    LEFT JOIN "tlkpEthnicity" e ON e."EthnicityID" = c."EthnicityID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = c."NativeLanguageID"
+    LEFT JOIN "srptNineDataElements_Child"("criFamilyID", "criEffectiveDate") h ON h."ChildName" = c."FirstName" || ' ' || c."LastName"
+    WHERE c."FamilyID" = "criFamilyID"
+    ORDER BY c."BirthDate"
+$$;
+
+-- The 9600's eligibility (the family's eligibilities in force, by code), income sources (by code: SP, EM, CS, CA, OC,
+-- OT, HV, FS) and need statuses (by code), each a flag; none when only the basic information is printed.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_Eligibility"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("CPS" boolean, "IE" boolean, "HL" boolean, "SH" boolean, "CAR" boolean, "FRPM" boolean) LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'CPS'), bool_or(x.c = 'IE'), bool_or(x.c = 'HL'), bool_or(x.c = 'SH'), bool_or(x.c = 'CAR'), bool_or(x.c = 'FRPM')
+    FROM (SELECT upper(e."EligibilityCode") c FROM "tlnkFamilyEligibility" l JOIN "tlkpEligibility" e ON e."EligibilityID" = l."EligibilityID"
+          WHERE l."FamilyID" = "criFamilyID" AND coalesce(l."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(l."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_IncomeSource"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("SP" boolean, "EM" boolean, "CS" boolean, "CA" boolean, "OC" boolean, "OT" boolean, "HV" boolean, "FS" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'SP'), bool_or(x.c = 'EM'), bool_or(x.c = 'CS'), bool_or(x.c = 'CA'), bool_or(x.c = 'OC'), bool_or(x.c = 'OT'),
+           bool_or(x.c = 'HV'), bool_or(x.c = 'FS')
+    FROM (SELECT upper(s."IncomeSourceCode") c FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+          WHERE i."IncomeFeeID" = (SELECT h."IncomeFeeID" FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" <= coalesce("criEffectiveDate", now())
+                                   ORDER BY h."EffectiveDate" DESC LIMIT 1)) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_NeedStatus"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0)
+RETURNS TABLE ("CPS" boolean, "PCI" boolean, "W" boolean, "ET" boolean, "SPH" boolean, "SE" boolean, "H" boolean, "CSPPNoNeed" boolean,
+               "CSPPFRPM" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT bool_or(x.c = 'CPS'), bool_or(x.c = 'PCI'), bool_or(x.c = 'W'), bool_or(x.c = 'ET'), bool_or(x.c = 'SPH'), bool_or(x.c = 'SE'),
+           bool_or(x.c = 'H'), bool_or(x.c = 'CSPPNONEED'), bool_or(x.c = 'CSPPFRPM')
+    FROM (SELECT upper(n."NeedStatusCode") c FROM "tlnkFamilyNeedStatus" s JOIN "tlkpNeedStatus" n ON n."NeedStatusID" = s."NeedStatusID"
+          WHERE s."FamilyID" = "criFamilyID" AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())) x
+    WHERE NOT coalesce("criPrintBlank", false)
+$$;
+
+-- The parent's employers and schools (ParentTypeID 1 the primary parent, else the secondary) and their hours.
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Notes" text, "Address" text, "City" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT x."Name", NULL::text, x."Address", x."City", x."ZipCode" FROM "srptNineDataElements_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
+$$;
+
+CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT x."StartDate", x."StopDate", x."Sunday", x."Monday", x."Tuesday", x."Wednesday", x."Thursday", x."Friday", x."Saturday"
+    FROM "srptNineDataElements_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
+$$;
+
+-- The family fee schedule that applies to a family on a date (the 9600 prints it), as the income screen finds it.
+CREATE OR REPLACE FUNCTION "GetFamilyFeeSchedule"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyFeeSchedule" integer) LANGUAGE sql STABLE AS $$
+    SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"("criFamilyID", "criEffectiveDate") g
+$$;
+
+-- The essential worker application prints the 9600's family, children and employment sections.
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "AgencyName" text, "AgencyPhone" text, "AgencyExtension" text, "FIPSCountyCode" text, "State" text,
+               "InitialServiceDate" timestamp, "SingleParent" boolean, "PrimaryParent" text, "SecondaryParent" text, "RelationshipCode" text,
+               "SecondaryRelationshipCode" text, "PrimaryHomePhone" text, "PrimaryOtherPhone" text, "SecondaryHomePhone" text,
+               "SecondaryOtherPhone" text, "Address" text, "City" text, "ZipCode" text, "FamilySize" integer, "TermDate" timestamp,
+               "ApplicationType" integer, "SectionVIIEligibilityAccepted" boolean, "SectionVIIEligibilityDenied" boolean, "ShowIncome" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT m."FamilyID", m."AgencyName", m."AgencyPhone", m."AgencyExtension", m."FIPSCountyCode", m."State", m."InitialServiceDate", m."SingleParent",
+           m."PrimaryParent", m."SecondaryParent", m."RelationshipCode", m."SecondaryRelationshipCode", m."PrimaryHomePhone", m."PrimaryOtherPhone",
+           m."SecondaryHomePhone", m."SecondaryOtherPhone", m."Address", m."City", m."ZipCode", m."FamilySize", m."TermDate", m."ApplicationType",
+           m."SectionVIIEligibilityAccepted", m."SectionVIIEligibilityDenied", m."ShowIncome"
+    FROM "srptMELRATIA9600"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank") m
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criExcludePrivateScheduleHours" boolean DEFAULT false)
+RETURNS TABLE ("FirstName" text, "MiddleName" text, "LastName" text, "BirthDate" timestamp, "Male" boolean, "Female" boolean, "Ethnicity" text,
+               "Indian" text, "Asian" text, "Black" text, "Hawaiian" text, "Caucasian" text, "NativeLanguageCode" text, "LimitedEnglish" boolean,
+               "SpecialNeedCode" text, "ProviderName" text, "ProviderTypeCode" text, "ProgramCode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_Child"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criExcludePrivateScheduleHours")
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("Name" text, "Notes" text, "Address" text, "City" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
+$$;
+
+CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
+    "criPrintBlank" boolean DEFAULT false, "criParentTypeID" integer DEFAULT 1)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
+               "Thursday" boolean, "Friday" boolean, "Saturday" boolean) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
+$$;
