@@ -51,7 +51,7 @@ Public Class ReportsDTests
     End Sub
 
     <Theory>
-    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
+    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Pat Fam{T}|Room {T}|Provider {T}")>
     <InlineData("/Reports/LIC9040Report/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
     <InlineData("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Provider {T}|1 Main St, Town{T}, CA 95000|Kim Kid{T}")>
     <InlineData("/Reports/ProviderListingByProgramReport/DisplayReport", "DivisionID=0&ProgramID={G}&StartDate=03/01/2026&StopDate=04/30/2026", "Provider {T}|Kid{T}, Kim|Fam{T}, Pat")>

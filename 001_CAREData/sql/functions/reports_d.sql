@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J181–J212: initial sheet, LIC-9040, monthly
+-- CARE report procedures as PostgreSQL functions (report jobs J181–J212: LIC-9040, monthly
 -- attendance billing, outstanding invoices, payment export log / GEARS / summary / validation, personal rights,
 -- provider count, enrollment count, listing by program, log notes, non-operational days, direct deposit).
 -- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one; IDs are
@@ -25,21 +25,6 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(kid, 0) = 0 OR sc."ChildID" = kid)
       AND (coalesce(fam, 0) = 0 OR c."FamilyID" = fam)
       AND (coalesce(aoc, 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = (aoc = 1))
-$$;
-
--- Initial sheet: each classroom's children for each business week (Monday to Friday) of the dates.
-CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
-    "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSortChild" double precision DEFAULT 0)
-RETURNS TABLE ("Semester" text, "SemesterYear" integer, "ChildName" text, "ParentName" text, "ClassName" text,
-               "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp, "ProviderName" text, "ClassroomID" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN extract(month FROM w) <= 6 THEN 'Spring' ELSE 'Fall' END, extract(year FROM w)::int, x."ChildName", x."ParentName",
-           x."ClassName", w, w + interval '4 days', x."ProviderName", x."ClassroomID"
-    FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criAgencyOwnedCenter") x
-    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
-    WHERE x."StartDate" <= w + interval '4 days' AND coalesce(x."StopDate", w) >= w
-    ORDER BY x."ProviderName", x."ClassName", w, CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
 $$;
 
 -- LIC-9040 facility roster: the children enrolled in the dates, with their physician and parents.
