@@ -187,6 +187,15 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
+        Assert.Contains("Header was successfully updated.", Site.Post("/Reports/PersonalRightsReport/SaveHeader/1", "DivisionID", "1",
+                        "AgencyName", "Licensing " & T, "Address", "5 Gov St", "City", "Capital", "Zip", "95814", "PhoneNumber", "9165551234"))
+        Assert.Contains("Licensing " & T, Site.GetPage("/Reports/PersonalRightsReport/ModifyHeader/1"))
+        AssertPdf(Report("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=1&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026"),
+                  "Licensing {T}|5 Gov St|Capital|Kim Kid{T}")
+    End Sub
+
+    <Fact>
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")
