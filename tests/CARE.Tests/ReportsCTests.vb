@@ -193,4 +193,41 @@ Public Class ReportsCTests
         Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
         Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
     End Sub
+    <Fact>
+    Public Sub J153_FeeProjectionProcessAndReport()
+        Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}
+        Assert.Contains("<form", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
+        Site.Post("/Reports/FamilyFeeProjectionReport/ProcessProjection", criteria)
+        ' January to June 2026 at 12.34 a weekday (22, 20, 22, 22, 21 and 22 days); February and March were billed
+        ' (300 and 75.50), so the revised projection is those plus January, April, May and June projected.
+        AssertPdf(Report("/Reports/FamilyFeeProjectionReport/DisplayReport", criteria), "Program " & T, "Fam" & T & ", Pat", "$271.48", "$246.80",
+                  "$1,591.86", "$375.50", "$1,449.08")
+        Assert.Contains("""success"":0", Site.GetPage("/Reports/FamilyFeeProjectionReport/ProjectionProcessCancel"))
+    End Sub
+    <Fact>
+    Public Sub J171_FENVARIO9516DWithHeader()
+        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Site.Post("/Reports/FENVARIO9516DReport/SaveHeader/" & division, "AgencyName", "Agency " & T, "County", "County " & T, "VendorCode", "V1",
+                  "FENVARIOAnalyst", "Ann", "ContractNumber", "K1")
+        Assert.Contains("value=""County " & T & """", Site.GetPage("/Reports/FENVARIO9516DReport/ModifyHeader/" & division))
+        ' March: 22 weekdays of enrollment, 2 attended (on 2 days of operation) and 1 excused; before it in the fiscal
+        ' year, January and February's 42 weekdays with 1 attended.
+        Dim file = Report("/Reports/FENVARIO9516DReport/DisplayReport", "DataSource", "1", "DivisionID", division, "StartDate", "03/01/2026",
+                          "StopDate", "03/31/2026", "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1")
+        AssertPdf(file, "Program " & T, "Agency " & T, "County " & T, "42", "22", "3")
+        Assert.Equal("1,2,1,2,42,22,1,3", Sql("SELECT concat_ws(',', ""PriorDaysOfOperation"", ""CurrentDaysOfOperation"", ""PriorPeriodDaysOfAttendance"", " &
+            """CurrentDaysOfAttendance"", ""DaysOfEnrollmentPrior"", ""DaysOfEnrollmentCurrent"", ""DaysOfEnrollmentPriorAdjusted"", ""DaysOfEnrollmentCurrentAdjusted"") " &
+            "FROM ""srptFENVARIO9516D""(true, 0, '2026-03-01', '2026-03-31', 0, 0, " & Prov & ", 1)"))
+    End Sub
+    <Theory>
+    <InlineData("1", "Fam{0}, Pat")>
+    <InlineData("2", "Pat Fam{0}")>
+    <InlineData("3", "Provider {0}")>
+    Public Sub J164_FamilyReportAndMailingLabels(format As String, name As String)
+        Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", format, "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+                          "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true", "ShowSchedules", "true")
+        Assert.Contains("%PDF", file)
+        Assert.Contains(String.Format(name, T), file)
+        Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
+    End Sub
 End Class

@@ -656,3 +656,472 @@ BEGIN
     END IF;
     RETURN QUERY SELECT "criAgencyName";
 END $$;
+
+-- Family fee projection for the fiscal year of StartDate (July to June), by family, child and program: each month's
+-- fees billed (Actual: posted fee lines, and adjustments with IncludeAdjustment), projected (Proj: the projection
+-- results that spCalc option 5 wrote from the schedules) and queued for billing (Pending: the fee queue). The revised
+-- annual projection takes the billed fee where a month was billed, else the projection. WaivedFee keeps the
+-- families that waive their fees; ProgramID is a comma list of programs, or none for all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeProjection"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProgramID" text DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
+    "criWaivedFee" boolean DEFAULT false, "criIncludeAdjustment" boolean DEFAULT false)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text, "ProgramID" integer, "ProgramName" text,
+               "JulActual" numeric, "AugActual" numeric, "SepActual" numeric, "OctActual" numeric, "NovActual" numeric, "DecActual" numeric, "JanActual" numeric, "FebActual" numeric, "MarActual" numeric, "AprActual" numeric, "MayActual" numeric, "JunActual" numeric, "TotalActual" numeric,
+               "JulProj" numeric, "AugProj" numeric, "SepProj" numeric, "OctProj" numeric, "NovProj" numeric, "DecProj" numeric, "JanProj" numeric, "FebProj" numeric, "MarProj" numeric, "AprProj" numeric, "MayProj" numeric, "JunProj" numeric, "TotalProj" numeric,
+               "JulPending" numeric, "AugPending" numeric, "SepPending" numeric, "OctPending" numeric, "NovPending" numeric, "DecPending" numeric, "JanPending" numeric, "FebPending" numeric, "MarPending" numeric, "AprPending" numeric, "MayPending" numeric, "JunPending" numeric,
+               "JulErr" text, "AugErr" text, "SepErr" text, "OctErr" text, "NovErr" text, "DecErr" text, "JanErr" text, "FebErr" text, "MarErr" text, "AprErr" text, "MayErr" text, "JunErr" text,
+               "RevisedAnnualProjection" numeric, "WaivedFees" numeric, "OverallProgramCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date((extract(year FROM "criStartDate") - CASE WHEN extract(month FROM "criStartDate") < 7 THEN 1 ELSE 0 END)::int, 7, 1) s),
+    x AS (
+        SELECT l."FamilyID", l."ChildID", l."ProgramID", extract(month FROM l."StartDate")::int m, 1 kind, l."Total" amt, 0::numeric waived
+        FROM "tblARLedger" l, fy
+        WHERE NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL AND l."StartDate" >= fy.s AND l."StartDate" < fy.s + interval '1 year'
+          AND (l."TransactionTypeID" IS DISTINCT FROM "FamilyFee_TransactionType"('A') OR coalesce("criIncludeAdjustment", false))
+        UNION ALL
+        SELECT r."FamilyID", r."ChildID", r."ProgramID", extract(month FROM r."StartDate")::int, 2, r."Total", coalesce(r."WaivedTotal", 0)
+        FROM "tblFamilyFeeProjectionResult" r, fy WHERE r."StartDate" >= fy.s AND r."StartDate" < fy.s + interval '1 year'
+        UNION ALL
+        SELECT q."FamilyID", q."ChildID", q."ProgramID", extract(month FROM q."StartDate")::int, 3, q."Total", 0
+        FROM "tblFamilyFeeQueue" q, fy WHERE q."StartDate" >= fy.s AND q."StartDate" < fy.s + interval '1 year'),
+    billed AS (SELECT DISTINCT x."ChildID", x."ProgramID", x.m FROM x WHERE x.kind = 1)
+    SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProgramID", p."ProgramName",
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 AND x.m = 6), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2 AND x.m = 6), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 7), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 8), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 9), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 10), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 11), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 12), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 1), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 2), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 3), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 4), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 5), 0),
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 3 AND x.m = 6), 0),
+           NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text, NULL::text,
+           coalesce(sum(x.amt) FILTER (WHERE x.kind = 1 OR (x.kind = 2 AND b.m IS NULL)), 0),
+           coalesce(sum(x.waived), 0), count(*) OVER (PARTITION BY p."ProgramID")
+    FROM x
+    LEFT JOIN billed b ON x.kind = 2 AND b."ChildID" = x."ChildID" AND b."ProgramID" = x."ProgramID" AND b.m = x.m
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND (coalesce("criProgramID", '') IN ('', '0') OR p."ProgramID"::text = ANY (string_to_array(replace("criProgramID", ' ', ''), ',')))
+      AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+      AND (coalesce("criWaivedFee", false) OR NOT coalesce(f."WaiveFee", false))
+    GROUP BY f."FamilyID", c."ChildID", p."ProgramID"
+    ORDER BY p."ProgramName", 2, 4
+$$;
+
+-- The projection's progress: spCalc writes the projection in one run, so the records written are the records done.
+CREATE OR REPLACE FUNCTION "FamilyFeeProjection_CheckStatus"()
+RETURNS TABLE ("TotalRecordCount" integer, "CurrentRecord" integer, "StartDate" timestamp, "StopDate" timestamp, "CurrentDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT count(*)::int, count(*)::int, min(r."StartDate"), max(r."StopDate"), now()::timestamp FROM "tblFamilyFeeProjectionResult" r
+$$;
+
+-- Cancelling a projection: spCalc runs to its end within the request that started it, so none is left running; the
+-- rows cancelled (none).
+CREATE OR REPLACE FUNCTION "sfrmFamilyFeeProjectionCancel"("criCancelled" integer DEFAULT 1)
+RETURNS integer
+LANGUAGE sql STABLE AS $$
+    SELECT 0
+$$;
+
+-- spCalc as the family fee projection calls it (option 5), with its WaivedFee criterion: the same calculation
+-- (payment.sql's spCalc hands option 5 to the family fee projection); a family that waives its fee is given no fee
+-- there, so WaivedFee changes nothing that is written.
+CREATE OR REPLACE FUNCTION "spCalc"("criWaivedFee" boolean, "criOption" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criProgramID" => "criProgramID",
+                    "criProviderID" => "criProviderID", "criStartDate" => "criStartDate", "criStopDate" => "criStopDate", "criUserID" => "criUserID",
+                    "criDivisionID" => "criDivisionID", "criSpecialistID" => "criSpecialistID", "criProgramGroupID" => "criProgramGroupID")
+$$;
+
+-- FENVARIO 9516D by program: for the prior period (the fiscal year's start, July 1st, to the day before StartDate)
+-- and the current one (StartDate to StopDate), the days the programs' providers operated (a day any child attended),
+-- the children's days of attendance, days of enrollment (scheduled weekdays) and adjusted days of enrollment (those
+-- attended or excused). Option true reads the current attendance, false the archive; AgencyOwnedCenter 1 keeps
+-- agency-owned centers. The days come from reports_a's rptaAttendanceDays.
+CREATE OR REPLACE FUNCTION "srptFENVARIO9516D"("criOption" boolean DEFAULT true, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0,
+    "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1)
+RETURNS TABLE ("ProgramID" integer, "GroupHeader" text, "PriorDaysOfOperation" bigint, "CurrentDaysOfOperation" bigint,
+               "PriorPeriodDaysOfAttendance" bigint, "CurrentDaysOfAttendance" bigint, "DaysOfEnrollmentPrior" bigint,
+               "DaysOfEnrollmentCurrent" bigint, "DaysOfEnrollmentPriorAdjusted" bigint, "DaysOfEnrollmentCurrentAdjusted" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date((extract(year FROM "criStartDate") - CASE WHEN extract(month FROM "criStartDate") < 7 THEN 1 ELSE 0 END)::int, 7, 1)::timestamp s),
+    d AS (SELECT x.*, x.d >= "criStartDate"::date cur
+          FROM fy, "rptaAttendanceDays"(fy.s, "criStopDate", "criDivisionID", 0, "criProviderID", 0, "criProgramGroupID", "criProgramID",
+                                        CASE WHEN coalesce("criOption", true) THEN 1 ELSE 2 END) x
+          JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+          LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+          WHERE (coalesce("criProgramID", 0) = 0 OR x."ProgramID" = "criProgramID")
+            AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+            AND (coalesce("criAgencyOwnedCenter", 1) <> 1 OR pr."AgencyOwnedCenter"))
+    SELECT d."ProgramID", p."ProgramName",
+           count(DISTINCT d.d) FILTER (WHERE NOT cur AND d."Attended"), count(DISTINCT d.d) FILTER (WHERE cur AND d."Attended"),
+           count(*) FILTER (WHERE NOT cur AND d."Attended"), count(*) FILTER (WHERE cur AND d."Attended"),
+           count(*) FILTER (WHERE NOT cur), count(*) FILTER (WHERE cur),
+           count(*) FILTER (WHERE NOT cur AND (d."Attended" OR d."Excused")), count(*) FILTER (WHERE cur AND (d."Attended" OR d."Excused"))
+    FROM d LEFT JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
+    GROUP BY d."ProgramID", p."ProgramName"
+    ORDER BY p."ProgramName"
+$$;
+
+-- The family report (ReportFormat 1: families, children and schedules), family mailing labels (2: one row a family) and
+-- provider labels (3: one row a provider). Applied criteria: division, family, specialist, child, program, program
+-- group, provider, provider types (a comma list), classroom, agency-owned center, Spanish, single parent and TANF (1
+-- yes, 2 no), zip codes, first-served, certification start/stop, cash-aid term, ineligibility and schedule dates,
+-- family and child termination (TermShow 1 terminated in From..To, 2 not terminated), family size and income (the
+-- latest income record; a To of 0 is no bound), child age and leave dates. The others are taken and not applied. UseMainAddress 1 prints the
+-- home address, else the mailing address.
+CREATE OR REPLACE FUNCTION "srptFamily"("criDivisionID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL,
+    "criFamilyStatusID" integer DEFAULT NULL,
+    "criFamilyStatusFrom" timestamp DEFAULT NULL,
+    "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" integer DEFAULT NULL,
+    "criNativeLanguageID" integer DEFAULT NULL,
+    "criSpanish" integer DEFAULT NULL,
+    "criSingleParent" integer DEFAULT NULL,
+    "criNeedStatusID" integer DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL,
+    "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" integer DEFAULT NULL,
+    "criTANF" integer DEFAULT NULL,
+    "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL,
+    "criCashAidTermDateFrom" timestamp DEFAULT NULL,
+    "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL,
+    "criFirstServedTo" timestamp DEFAULT NULL,
+    "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL,
+    "criCertStopFrom" timestamp DEFAULT NULL,
+    "criCertStopTo" timestamp DEFAULT NULL,
+    "criZipCodeGroupID" integer DEFAULT NULL,
+    "criFamilyTermShow" integer DEFAULT NULL,
+    "criFamilyTerminationReasonID" integer DEFAULT NULL,
+    "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL,
+    "criIneligibilityDateTo" timestamp DEFAULT NULL,
+    "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL,
+    "criRankFrom" integer DEFAULT NULL,
+    "criRankTo" integer DEFAULT NULL,
+    "criSizeFrom" integer DEFAULT NULL,
+    "criSizeTo" integer DEFAULT NULL,
+    "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL,
+    "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL,
+    "criSpecialNeeds" integer DEFAULT NULL,
+    "criExceptionalNeeds" integer DEFAULT NULL,
+    "criSeverelyHandicapped" integer DEFAULT NULL,
+    "criChildStatusID" integer DEFAULT NULL,
+    "criChildStatusFrom" timestamp DEFAULT NULL,
+    "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" integer DEFAULT NULL,
+    "criAgencyOwnedCenter" integer DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL,
+    "criChildAgeTo" numeric DEFAULT NULL,
+    "criEnrolledStartDate" timestamp DEFAULT NULL,
+    "criEnrolledStopDate" timestamp DEFAULT NULL,
+    "criChildTermShow" integer DEFAULT NULL,
+    "criChildTerminationReasonID" integer DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL,
+    "criChildTermTo" timestamp DEFAULT NULL,
+    "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL,
+    "criChildLOAStopFrom" timestamp DEFAULT NULL,
+    "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criProviderTypeID" text DEFAULT NULL,
+    "criChildEthnicityID" integer DEFAULT NULL,
+    "criChildRaceID" integer DEFAULT NULL,
+    "criSchoolID" integer DEFAULT NULL,
+    "criSchoolTrackID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL,
+    "criScheduleDateFrom" timestamp DEFAULT NULL,
+    "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" integer DEFAULT NULL,
+    "criSortBy" boolean DEFAULT NULL,
+    "criReportFormat" integer DEFAULT NULL,
+    "criUseMainAddress" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyName" text, "FamilyAddress1" text,
+               "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "PrimaryHomePhone" text, "PrimaryCellPhone" text,
+               "PrimaryEmailAddress" text, "PrimarySSN" text, "sFirstName" text, "sLastName" text, "FirstServedDate" timestamp,
+               "CertstartDate" timestamp, "CertStopDate" timestamp, "IneligibilityDate" timestamp, "CashAidTermDate" timestamp,
+               "FamilyTermDate" timestamp, "IncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FamilyFeeType" integer,
+               "CurrentFeeEffectiveDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "TANFDecision" text, "SingleParentDecision" text,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "Childage" integer, "ChildTermDate" timestamp, "SSN" text,
+               "ScheduleID" integer, "Startdate" timestamp, "STopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ClassroomName" text, "ProgramID" integer, "Programname" text, "AgencyOwnedCenterDecision" text, "Address1" text, "Address2" text,
+               "City" text, "State" text, "ZipCode" text, "AgencyHeader" text, "SortOrderID" bigint, "Cri_DivisionName" text, "Cri_FamilyID" integer)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName" fam,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."Address1" ELSE f."MailAddress1" END a1,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."Address2" ELSE f."MailAddress2" END a2,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."City" ELSE f."MailCity" END ci,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."State" ELSE f."MailState" END st,
+               CASE WHEN coalesce("criUseMainAddress", 1) = 1 OR f."MailAddress1" IS NULL THEN f."ZipCode" ELSE f."MailZipCode" END zi,
+               f."PrimaryHomePhone", f."PrimaryCellPhone", f."PrimaryEmailAddress", f."PrimarySSN", sp."FirstName" sf, sp."LastName" sl,
+               f."FirstServedDate", f."CertStartDate", f."CertStopDate", f."IneligibilityDate", f."CashAidTermDate", f."TermDate" ft,
+               h."IncomeTotal", h."Size"::int sz, h."Rank"::int rk, h."Percentile", h."FamilyFeeType"::int fft, h."FamilyFeeEffectiveDate",
+               ff."FTFee", ff."PTFee", CASE WHEN f."OnAid" THEN 'Yes' ELSE 'No' END tanf, CASE WHEN f."SingleParent" THEN 'Yes' ELSE 'No' END single,
+               c."ChildID", c."FirstName", c."LastName", c."BirthDate", extract(year FROM age(current_date, c."BirthDate"))::int age, c."TermDate" ct, c."SSN",
+               s."ScheduleID", s."StartDate", s."StopDate", pr."ProviderID", pr."ProviderName", pt."ProviderType", cl."ClassName",
+               sd."ProgramID", p."ProgramName", CASE WHEN pr."AgencyOwnedCenter" THEN 'Yes' ELSE 'No' END aoc,
+               pr."Address1" pa1, pr."Address2" pa2, pr."City" pci, pr."State" pst, pr."ZipCode" pzi,
+               (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1) agency,
+               (SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID") div
+        FROM "tblFamily" f
+        LEFT JOIN LATERAL (SELECT x."FirstName", x."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" x ON x."SpecialistID" = fs."SpecialistID"
+                           WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+        LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee" FROM "tsysFamilyFee" x WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                           AND x."EffectiveDate" <= h."EffectiveDate" ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) ff ON true
+        LEFT JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+        LEFT JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+             AND s."StartDate" <= coalesce("criScheduleDateTo", 'infinity') AND coalesce(s."StopDate", 'infinity') >= coalesce("criScheduleDateFrom", '-infinity')
+        LEFT JOIN LATERAL (SELECT x."ProgramID" FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID" ORDER BY x."ScheduleDetailID" LIMIT 1) sd ON true
+        LEFT JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
+        LEFT JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+        LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = pr."ProviderTypeID"
+        LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
+          AND (coalesce("criSpanish", 0) NOT IN (1, 2) OR coalesce(f."Spanish", false) = ("criSpanish" = 1))
+          AND (coalesce("criSingleParent", 0) NOT IN (1, 2) OR coalesce(f."SingleParent", false) = ("criSingleParent" = 1))
+          AND (coalesce("criTANF", 0) NOT IN (1, 2) OR coalesce(f."OnAid", false) = ("criTANF" = 1))
+          AND ("criZipCodeFrom" IS NULL OR f."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR f."ZipCode" <= "criZipCodeTo")
+          AND ("criFirstServedFrom" IS NULL OR f."FirstServedDate" >= "criFirstServedFrom") AND ("criFirstServedTo" IS NULL OR f."FirstServedDate" <= "criFirstServedTo")
+          AND ("criCertStartFrom" IS NULL OR f."CertStartDate" >= "criCertStartFrom") AND ("criCertStartTo" IS NULL OR f."CertStartDate" <= "criCertStartTo")
+          AND ("criCertStopFrom" IS NULL OR f."CertStopDate" >= "criCertStopFrom") AND ("criCertStopTo" IS NULL OR f."CertStopDate" <= "criCertStopTo")
+          AND ("criCashAidTermDateFrom" IS NULL OR f."CashAidTermDate" >= "criCashAidTermDateFrom") AND ("criCashAidTermDateTo" IS NULL OR f."CashAidTermDate" <= "criCashAidTermDateTo")
+          AND ("criIneligibilityDateFrom" IS NULL OR f."IneligibilityDate" >= "criIneligibilityDateFrom") AND ("criIneligibilityDateTo" IS NULL OR f."IneligibilityDate" <= "criIneligibilityDateTo")
+          AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate" BETWEEN coalesce("criFamilyTermFrom", '-infinity') AND coalesce("criFamilyTermTo", 'infinity')))
+          AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
+          AND ("criSizeFrom" IS NULL OR h."Size" >= "criSizeFrom") AND (coalesce("criSizeTo", 0) = 0 OR h."Size" <= "criSizeTo")
+          AND ("criIncomeTotalFrom" IS NULL OR h."IncomeTotal" >= "criIncomeTotalFrom") AND (coalesce("criIncomeTotalTo", 0) = 0 OR h."IncomeTotal" <= "criIncomeTotalTo")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR sd."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR p."ProgramGroupID" = "criProgramGroupID")
+          AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+          AND (coalesce("criProviderTypeID", '') IN ('', '0') OR pr."ProviderTypeID"::text = ANY (string_to_array(replace("criProviderTypeID", ' ', ''), ',')))
+          AND (coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+          AND ("criChildAgeFrom" IS NULL OR extract(year FROM age(current_date, c."BirthDate")) >= "criChildAgeFrom")
+          AND ("criChildAgeTo" IS NULL OR extract(year FROM age(current_date, c."BirthDate")) <= "criChildAgeTo")
+          AND (coalesce("criChildTermShow", 0) <> 1 OR (c."TermDate" IS NOT NULL AND c."TermDate" BETWEEN coalesce("criChildTermFrom", '-infinity') AND coalesce("criChildTermTo", 'infinity')))
+          AND (coalesce("criChildTermShow", 0) <> 2 OR c."TermDate" IS NULL)
+          AND ("criChildLOAStartFrom" IS NULL OR c."LOAStartDate" >= "criChildLOAStartFrom") AND ("criChildLOAStartTo" IS NULL OR c."LOAStartDate" <= "criChildLOAStartTo")
+          AND ("criChildLOAStopFrom" IS NULL OR c."LOAStopDate" >= "criChildLOAStopFrom") AND ("criChildLOAStopTo" IS NULL OR c."LOAStopDate" <= "criChildLOAStopTo"))
+    SELECT DISTINCT ON (CASE coalesce("criReportFormat", 1) WHEN 2 THEN r."FamilyID"::text WHEN 3 THEN r."ProviderID"::text
+                        ELSE r."FamilyID" || '-' || coalesce(r."ChildID", 0) || '-' || coalesce(r."ScheduleID", 0) END)
+           r."FamilyID", r."PrimaryFirstName", r."PrimaryLastName", r.fam, r.a1, r.a2, r.ci, r.st, r.zi, r."PrimaryHomePhone", r."PrimaryCellPhone",
+           r."PrimaryEmailAddress", r."PrimarySSN", r.sf, r.sl, r."FirstServedDate", r."CertStartDate", r."CertStopDate", r."IneligibilityDate",
+           r."CashAidTermDate", r.ft, r."IncomeTotal", r.sz, r.rk, r."Percentile", r.fft, r."FamilyFeeEffectiveDate", r."FTFee", r."PTFee", r.tanf, r.single,
+           r."ChildID", r."FirstName", r."LastName", r."BirthDate", r.age, r.ct, r."SSN", r."ScheduleID", r."StartDate", r."StopDate", r."ProviderID",
+           r."ProviderName", r."ProviderType", r."ClassName", r."ProgramID", r."ProgramName", r.aoc, r.pa1, r.pa2, r.pci, r.pst, r.pzi, r.agency,
+           row_number() OVER (), r.div, "criFamilyID"
+    FROM r
+    WHERE coalesce("criReportFormat", 1) <> 3 OR r."ProviderID" IS NOT NULL
+    ORDER BY CASE coalesce("criReportFormat", 1) WHEN 2 THEN r."FamilyID"::text WHEN 3 THEN r."ProviderID"::text
+             ELSE r."FamilyID" || '-' || coalesce(r."ChildID", 0) || '-' || coalesce(r."ScheduleID", 0) END
+$$;
+
+-- The same with the provider type as one ID (the export sends the integer field ProviderTypeID).
+CREATE OR REPLACE FUNCTION "srptFamily"("criProviderTypeID" integer, "criDivisionID" integer DEFAULT NULL,
+    "criFamilyID" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL,
+    "criFamilyStatusID" integer DEFAULT NULL,
+    "criFamilyStatusFrom" timestamp DEFAULT NULL,
+    "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" integer DEFAULT NULL,
+    "criNativeLanguageID" integer DEFAULT NULL,
+    "criSpanish" integer DEFAULT NULL,
+    "criSingleParent" integer DEFAULT NULL,
+    "criNeedStatusID" integer DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL,
+    "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" integer DEFAULT NULL,
+    "criTANF" integer DEFAULT NULL,
+    "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL,
+    "criCashAidTermDateFrom" timestamp DEFAULT NULL,
+    "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL,
+    "criFirstServedTo" timestamp DEFAULT NULL,
+    "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL,
+    "criCertStopFrom" timestamp DEFAULT NULL,
+    "criCertStopTo" timestamp DEFAULT NULL,
+    "criZipCodeGroupID" integer DEFAULT NULL,
+    "criFamilyTermShow" integer DEFAULT NULL,
+    "criFamilyTerminationReasonID" integer DEFAULT NULL,
+    "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL,
+    "criIneligibilityDateTo" timestamp DEFAULT NULL,
+    "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL,
+    "criRankFrom" integer DEFAULT NULL,
+    "criRankTo" integer DEFAULT NULL,
+    "criSizeFrom" integer DEFAULT NULL,
+    "criSizeTo" integer DEFAULT NULL,
+    "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL,
+    "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL,
+    "criSpecialNeeds" integer DEFAULT NULL,
+    "criExceptionalNeeds" integer DEFAULT NULL,
+    "criSeverelyHandicapped" integer DEFAULT NULL,
+    "criChildStatusID" integer DEFAULT NULL,
+    "criChildStatusFrom" timestamp DEFAULT NULL,
+    "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" integer DEFAULT NULL,
+    "criAgencyOwnedCenter" integer DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL,
+    "criChildAgeTo" numeric DEFAULT NULL,
+    "criEnrolledStartDate" timestamp DEFAULT NULL,
+    "criEnrolledStopDate" timestamp DEFAULT NULL,
+    "criChildTermShow" integer DEFAULT NULL,
+    "criChildTerminationReasonID" integer DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL,
+    "criChildTermTo" timestamp DEFAULT NULL,
+    "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL,
+    "criChildLOAStopFrom" timestamp DEFAULT NULL,
+    "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criChildEthnicityID" integer DEFAULT NULL,
+    "criChildRaceID" integer DEFAULT NULL,
+    "criSchoolID" integer DEFAULT NULL,
+    "criSchoolTrackID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL,
+    "criScheduleDateFrom" timestamp DEFAULT NULL,
+    "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" integer DEFAULT NULL,
+    "criSortBy" boolean DEFAULT NULL,
+    "criReportFormat" integer DEFAULT NULL,
+    "criUseMainAddress" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyName" text, "FamilyAddress1" text,
+               "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text, "FamilyZipCode" text, "PrimaryHomePhone" text, "PrimaryCellPhone" text,
+               "PrimaryEmailAddress" text, "PrimarySSN" text, "sFirstName" text, "sLastName" text, "FirstServedDate" timestamp,
+               "CertstartDate" timestamp, "CertStopDate" timestamp, "IneligibilityDate" timestamp, "CashAidTermDate" timestamp,
+               "FamilyTermDate" timestamp, "IncomeTotal" numeric, "Size" integer, "Rank" integer, "Percentile" numeric, "FamilyFeeType" integer,
+               "CurrentFeeEffectiveDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "TANFDecision" text, "SingleParentDecision" text,
+               "ChildID" integer, "FirstName" text, "LastName" text, "BirthDate" timestamp, "Childage" integer, "ChildTermDate" timestamp, "SSN" text,
+               "ScheduleID" integer, "Startdate" timestamp, "STopDate" timestamp, "ProviderID" integer, "ProviderName" text, "ProviderType" text,
+               "ClassroomName" text, "ProgramID" integer, "Programname" text, "AgencyOwnedCenterDecision" text, "Address1" text, "Address2" text,
+               "City" text, "State" text, "ZipCode" text, "AgencyHeader" text, "SortOrderID" bigint, "Cri_DivisionName" text, "Cri_FamilyID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptFamily"("criDivisionID" => "criDivisionID", "criFamilyID" => "criFamilyID", "criSpecialistID" => "criSpecialistID", "criFamilyStatusID" => "criFamilyStatusID", "criFamilyStatusFrom" => "criFamilyStatusFrom", "criFamilyStatusTo" => "criFamilyStatusTo", "criEthnicityID" => "criEthnicityID", "criNativeLanguageID" => "criNativeLanguageID", "criSpanish" => "criSpanish", "criSingleParent" => "criSingleParent", "criNeedStatusID" => "criNeedStatusID", "criNeedStatusStartDate" => "criNeedStatusStartDate", "criNeedStatusStopDate" => "criNeedStatusStopDate", "criEligibilityID" => "criEligibilityID", "criTANF" => "criTANF", "criZipCodeFrom" => "criZipCodeFrom", "criZipCodeTo" => "criZipCodeTo", "criCashAidTermDateFrom" => "criCashAidTermDateFrom", "criCashAidTermDateTo" => "criCashAidTermDateTo", "criFirstServedFrom" => "criFirstServedFrom", "criFirstServedTo" => "criFirstServedTo", "criCertStartFrom" => "criCertStartFrom", "criCertStartTo" => "criCertStartTo", "criCertStopFrom" => "criCertStopFrom", "criCertStopTo" => "criCertStopTo", "criZipCodeGroupID" => "criZipCodeGroupID", "criFamilyTermShow" => "criFamilyTermShow", "criFamilyTerminationReasonID" => "criFamilyTerminationReasonID", "criFamilyTermFrom" => "criFamilyTermFrom", "criFamilyTermTo" => "criFamilyTermTo", "criIneligibilityDateFrom" => "criIneligibilityDateFrom", "criIneligibilityDateTo" => "criIneligibilityDateTo", "criIncomeTotalFrom" => "criIncomeTotalFrom", "criIncomeTotalTo" => "criIncomeTotalTo", "criRankFrom" => "criRankFrom", "criRankTo" => "criRankTo", "criSizeFrom" => "criSizeFrom", "criSizeTo" => "criSizeTo", "criPercentileFrom" => "criPercentileFrom", "criPercentileTo" => "criPercentileTo", "criCurrentFeeEffectiveDateFrom" => "criCurrentFeeEffectiveDateFrom", "criCurrentFeeEffectiveDateTo" => "criCurrentFeeEffectiveDateTo", "criChildID" => "criChildID", "criProgramID" => "criProgramID", "criProgramGroupID" => "criProgramGroupID", "criSpecialNeeds" => "criSpecialNeeds", "criExceptionalNeeds" => "criExceptionalNeeds", "criSeverelyHandicapped" => "criSeverelyHandicapped", "criChildStatusID" => "criChildStatusID", "criChildStatusFrom" => "criChildStatusFrom", "criChildStatusTo" => "criChildStatusTo", "criProtectiveServices" => "criProtectiveServices", "criAgencyOwnedCenter" => "criAgencyOwnedCenter", "criChildAgeFrom" => "criChildAgeFrom", "criChildAgeTo" => "criChildAgeTo", "criEnrolledStartDate" => "criEnrolledStartDate", "criEnrolledStopDate" => "criEnrolledStopDate", "criChildTermShow" => "criChildTermShow", "criChildTerminationReasonID" => "criChildTerminationReasonID", "criChildTermFrom" => "criChildTermFrom", "criChildTermTo" => "criChildTermTo", "criChildLOAStartFrom" => "criChildLOAStartFrom", "criChildLOAStartTo" => "criChildLOAStartTo", "criChildLOAStopFrom" => "criChildLOAStopFrom", "criChildLOAStopTo" => "criChildLOAStopTo", "criProviderTypeID" => "criProviderTypeID"::text, "criChildEthnicityID" => "criChildEthnicityID", "criChildRaceID" => "criChildRaceID", "criSchoolID" => "criSchoolID", "criSchoolTrackID" => "criSchoolTrackID", "criProviderID" => "criProviderID", "criScheduleDateFrom" => "criScheduleDateFrom", "criScheduleDateTo" => "criScheduleDateTo", "criClassroomID" => "criClassroomID", "criSortBy" => "criSortBy", "criReportFormat" => "criReportFormat", "criUseMainAddress" => "criUseMainAddress", "criExport" => "criExport")
+$$;
+
+-- A family's employment for the family report's employment sub-report.
+CREATE OR REPLACE FUNCTION "srptFamily_Employment"("criFamilyID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyEmploymentID" integer, "ParentType" text, "CompanyName" text, "IndustryType" text, "EffectiveStartDate" timestamp,
+               "EffectiveStopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT e."FamilyEmploymentID", CASE e."ParentTypeID" WHEN 2 THEN 'Secondary' ELSE 'Primary' END, e."CompanyName", i."IndustryType",
+           e."StartDate", e."StopDate"
+    FROM "tblFamilyEmployment" e LEFT JOIN "tlkpIndustryType" i ON i."IndustryTypeID" = e."IndustryTypeID"
+    WHERE e."FamilyID" = "criFamilyID"
+    ORDER BY e."ParentTypeID", e."StartDate"
+$$;
+
+-- A family's statement: the A/R ledger lines in the period (charges positive, payments and credits negative), each
+-- with the running balance after the balance brought forward (PriorCharges: the lines before StartDate); the period's
+-- charges (CurrentCharges); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
+-- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
+-- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
+CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+    "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL,
+    "criTransactionTypeID" integer DEFAULT 0, "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT NULL, "criVoid" integer DEFAULT 0, "criProviderID" integer DEFAULT NULL,
+    "criLimitToProgram" boolean DEFAULT false, "criReferenceNum" text DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaperless" integer DEFAULT 2)
+RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "FamilyAddress" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+               "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text, "ACity" text, "AState" text,
+               "AZipCode" text, "AgencyCityStZip" text, "StatementStart" timestamp, "StatementStop" timestamp, "ProgramID" integer,
+               "InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric,
+               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT l.*, coalesce(l."InvoiceDate", l."LedgerDate") d FROM "tblARLedger" l
+        WHERE coalesce(l."Void", false) = (coalesce("criVoid", 0) = 1)
+          AND (coalesce("criInvoiceID", 0) = 0 OR l."InvoiceID" = "criInvoiceID")
+          AND (coalesce("criTransactionTypeID", 0) = 0 OR l."TransactionTypeID" = "criTransactionTypeID")
+          AND (NOT coalesce("criLimitToProgram", false) OR coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
+          AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID")
+          AND ("criReferenceNum" IS NULL OR l."ReferenceNo" = "criReferenceNum")),
+    fam AS (
+        SELECT f.*, coalesce((SELECT sum(l."Total") FROM l WHERE l."FamilyID" = f."FamilyID" AND l.d < "criStartDate"), 0) prior,
+               coalesce((SELECT sum(l."Total") FROM l WHERE l."FamilyID" = f."FamilyID" AND l.d <= coalesce("criStopDate", 'infinity')), 0) bal
+        FROM "tblFamily" f
+        WHERE (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criFamilyTerminatedStatus", 0) <> 0 OR f."TermDate" IS NULL)
+          AND (coalesce("criFamilyTerminatedStatus", 0) <> 2 OR f."TermDate" IS NOT NULL)
+          AND (coalesce("criPaperless", 2) NOT IN (0, 1) OR coalesce(f."Paperless", false) = ("criPaperless" = 1))
+          AND (coalesce("criProgramID", 0) = 0 OR EXISTS (SELECT 1 FROM l WHERE l."FamilyID" = f."FamilyID" AND l."ProgramID" = "criProgramID"))
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID")))
+    SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode",
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+           a."AgencyName", a."Address1", a."Phone", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
+           "criStartDate", "criStopDate", l."ProgramID", l."InvoiceID", l."InvoiceDate", to_char(l.d, 'MM/DD/YYYY'), coalesce(l."Description", t."TransactionType"),
+           CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, CASE WHEN l."Total" < 0 THEN -l."Total" ELSE 0 END,
+           f.prior + sum(l."Total") OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID"), f.prior,
+           sum(CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END) OVER (PARTITION BY f."FamilyID"), f."PaymentPlanDate",
+           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
+    FROM fam f
+    JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+    LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = coalesce(nullif("criAgencyID", 0), (SELECT min(x."AgencyID") FROM "tblAgency" x))
+    WHERE (coalesce("criBalanceType", 0) <> 1 OR f.bal > 0) AND (coalesce("criBalanceType", 0) <> 2 OR f.bal < 0)
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", l.d, l."LedgerID"
+$$;
