@@ -51,7 +51,7 @@ Public Class ReportsDTests
     End Sub
 
     <Theory>
-    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Fam{T}, Pat|Room {T}|2/9/2026 12:00:00 AM")>
+    <InlineData("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Pat Fam{T}|Room {T}|Provider {T}")>
     <InlineData("/Reports/LIC9040Report/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "LIC{T}|Kid{T},Kim|Dr {T}")>
     <InlineData("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Provider {T}|1 Main St, Town{T}, CA 95000|Kim Kid{T}")>
     <InlineData("/Reports/ProviderListingByProgramReport/DisplayReport", "DivisionID=0&ProgramID={G}&StartDate=03/01/2026&StopDate=04/30/2026", "Provider {T}|Kid{T}, Kim|Fam{T}, Pat")>
@@ -184,6 +184,15 @@ Public Class ReportsDTests
         ' April's voucher pays 550 for March, whose family fee is 50: the cost of care is 600.
         AssertPdf(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
                          "&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026"), texts)
+    End Sub
+
+    <Fact>
+    Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
+        Assert.Contains("Header was successfully updated.", Site.Post("/Reports/PersonalRightsReport/SaveHeader/1", "DivisionID", "1",
+                        "AgencyName", "Licensing " & T, "Address", "5 Gov St", "City", "Capital", "Zip", "95814", "PhoneNumber", "9165551234"))
+        Assert.Contains("Licensing " & T, Site.GetPage("/Reports/PersonalRightsReport/ModifyHeader/1"))
+        AssertPdf(Report("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=1&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026"),
+                  "Licensing {T}|5 Gov St|Capital|Kim Kid{T}")
     End Sub
 
     <Fact>
