@@ -1,5 +1,5 @@
 -- Rows for the report tests of ReportsETests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
--- voided payment, a waived-fee income history, a rate book with a rate to age 4, a regional market rate, a school
+-- voided payment, a waived-fee income history, a rate book with a rate to age 4, regional market rates below the schedule's rate, a school
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
 -- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, and the export
 -- date of its payment.
@@ -45,7 +45,9 @@ BEGIN
     UPDATE "tblSchedule" SET "StopDate" = NULL WHERE "ScheduleID" = sch;
     INSERT INTO "tlkpRMRDescription" ("RMRDescription") VALUES ('RMR __T__') RETURNING "RMRDescriptionID" INTO rmr;
     INSERT INTO "tlkpRegionalMarketRate" ("RMRDescriptionID", "EffectiveDate", "ProviderTypeID", "AgeBracketID", "CareTimeID", "RateTypeID", "Rate")
-        VALUES (rmr, '2025-07-01', ptp, ab, ct, rt, 1111.22), (rmr, '2026-07-01', ptp, ab, ct, rt, 1333.44);
+        VALUES (rmr, '2025-07-01', ptp, ab, ct, rt, 11.22), (rmr, '2026-07-01', ptp, ab, ct, rt, 33.44);
+    UPDATE "tblProvider" SET "RMRDescriptionID" = rmr, "ProviderTypeID" = ptp WHERE "ProviderID" = prov;
+    UPDATE "tblScheduleDetail" SET "RateTypeID" = rt WHERE "ScheduleID" = sch;
     INSERT INTO "tlkpSchoolDistrict" ("SchoolDistrictID", "SchoolDistrict") VALUES (sd, 'District __T__');
     INSERT INTO "tblSchool" ("SchoolID", "SchoolName", "SchoolDistrictID", "Inactive")
         SELECT coalesce(max("SchoolID"), 0) + 1, 'School __T__', sd, false FROM "tblSchool";

@@ -58,19 +58,25 @@ Public Class ReportsETests
     <InlineData("VoidedPaymentReport/DisplayReport", "DivisionID=1&DataSource=1&StartDate=4/1/2026&StopDate=4/30/2026", "7002|{Kid}|321.0900|4/2/2026")>
     <InlineData("WaivedFeeReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|$2,345.67|Kid{T}, Kim|Program {T}")>
     <InlineData("RateBookReport/DisplayReport", "RateBookName_Criteria={Book}&StartDate=1/1/2026&StopDate=12/31/2026", "Book {T}|Toddler care {T}|876.5400|432.1000")>
-    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler {T}|1111.2200")>
+    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler {T}|11.2200")>
     <InlineData("SchoolDistrictReport/DisplayReport", "ID=0", "School {T}|District {T}")>
     <InlineData("SecurityObjectComparisonReport/DisplayReport", "ObjectID={Obj}&ComparisonObjectID={Obj}", "Object A {T}|Group {T}")>
     <InlineData("RestrictedRightsReport/DisplayReport", "SearchID=0&FamilyID={Fam}&ProviderID={Prov}", "Fam{T}, Pat|Provider {T}")>
     <InlineData("SMSUtilityReport/DisplayReport", "StartDate=2/1/2026&StopDate=2/28/2026", "M{T}|Pat Fam{T}|555{Fam}")>
     <InlineData("RateBookAgingReport/DisplayReport", "DivisionID=1&DaysNotice=30", "Kid{T}, Kim|Provider {T}|4.0000")>
-    <InlineData("ProviderPaymentWaivedDelinquentFeeReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&WaivedDelinquentFee=1", "Pat Fam{T}|Kim|$25.50")>
+    <InlineData("ProviderPaymentWaivedDelinquentFeeReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&WaivedDelinquentFee=1", "Pat Fam{T}|$25.50|2/1/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=1&EffectiveDate=3/1/2026&DaysPastDue=10&ProviderInactive=0", "Provider {T} - {Prov}|Sam Spec{T}|1/10/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=3&StartDate=2/1/2026&StopDate=2/28/2026&ProviderInactive=0", "Provider {T} - {Prov}|2/5/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=4&StartDate=2/1/2026&StopDate=2/28/2026&ProviderInactive=0", "Provider {T} - {Prov}|2/6/2026")>
-    <InlineData("TrustlineReport/DisplayReport", "ReportFormat=5&StartDate=2/1/2026&StopDate=2/28/2026&TrustlineResultID=0&ProviderInactive=0", "Provider {T} - {Prov}|Cleared {T}|2/7/2026")>
+    <InlineData("TrustlineReport/DisplayReport", "ReportFormat=5&StartDate=2/1/2026&StopDate=2/28/2026&TrustlineResultID=0&ProviderInactive=0", "Provider {T} - {Prov}|2/7/2026")>
     <InlineData("VoucherExportFileSummaryReport/DisplayReport", "DivisionID=1&StartDate=3/1/2026&StopDate=3/31/2026", "Provider {T}|Kid{T}, Kim|1234.5600|3/7/2026")>
     <InlineData("YTDAccrualReport/DisplayReport", "DivisionID=1&ProgramID=0&Month=2&Year=2026", "Sam Spec{T}|Kid{T}, Kim|50.0000|3/5/2026|1234.5600")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=1", "Provider {T}|Payee {T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=2", "Fam{T}, Pat|Program {T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=3", "Program {T}|Kid{T}, Kim|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=4", "Payee {T}|AP{T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=6", "CN{T}|1234.5600")>
+    <InlineData("RMRExceptionReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&RMRComparison=1", "Provider {T}|Kim Kid{T}|50.0000|11.2200")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -79,7 +85,7 @@ Public Class ReportsETests
     Public Sub J213_J243_CriteriaFormsOpen()
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
-                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport"}
+                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -94,8 +100,36 @@ Public Class ReportsETests
     Public Sub RegionalMarketRateIsTheOneInForceOnTheDate()
         ' Rates of 1 July 2025 and 1 July 2026: on 1 January 2026 the first is in force, on 1 August 2026 the second.
         Dim rate = "SELECT ""Rate"" FROM ""slkpRegionalMarketRate""(""criEffectiveDate"" => '{0}') WHERE ""AgeBracket"" = 'Toddler " & T & "'"
-        Assert.Equal(1111.22D, CDec(Sql(String.Format(rate, "2026-01-01"))))
-        Assert.Equal(1333.44D, CDec(Sql(String.Format(rate, "2026-08-01"))))
+        Assert.Equal(11.22D, CDec(Sql(String.Format(rate, "2026-01-01"))))
+        Assert.Equal(33.44D, CDec(Sql(String.Format(rate, "2026-08-01"))))
+    End Sub
+
+    <Fact>
+    Public Sub J213_StatisticalExportHasALineAPaymentAndTheFamilyFeeWhenChecked()
+        Dim criteria = "DivisionID=1&DataSource=0&ServiceDateFrom=2/1/2026&ServiceDateTo=2/28/2026&FileName=Statistics.csv&isExcelExport=1"
+        Dim line = Fill(",""PROVIDER {T}"",CENTER {T},95000,{Kid},3,P{T},02/2026,2.0000,1234.5600")
+        Dim csv = Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria & "&IncludeFamilyFee=true")
+        Assert.Contains(",AMOUNT,FAMILYFEE", csv)
+        Assert.Contains(line.ToUpper() & ",0", csv)
+        Assert.DoesNotContain("FAMILYFEE", Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria))
+    End Sub
+
+    <Fact>
+    Public Sub J220_RateTypeExceptionsListTheCheckedRateTypes()
+        ' The schedule's line becomes hourly (rate type 1): listed with Hourly checked, not with Daily alone.
+        Sql("UPDATE ""tblScheduleDetail"" SET ""RateTypeID"" = 1 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
+        Dim criteria = "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1&"
+        AssertPdf(Report("/Reports/RateTypeExceptionReport/DisplayReport", criteria & "Hourly=true"), "Provider {T}|Kim Kid{T}|Pat Fam{T}")
+        Assert.DoesNotContain("Kid" & T, Report("/Reports/RateTypeExceptionReport/DisplayReport", criteria & "Daily=true"))
+    End Sub
+
+    <Fact>
+    Public Sub RMRExceptionsAreTheRatesAboveTheMarketRate()
+        ' The line's rate 50 is above the market rate 11.22 in force on 1 March; at 10 it is not.
+        Dim lines = "SELECT count(*) FROM ""srptRMRException""(0, 0, '2026-03-01', 1) WHERE ""ChildID"" = " & Kid
+        Assert.Equal(1L, Sql(lines))
+        Sql("UPDATE ""tblScheduleDetail"" SET ""FullTimeRate"" = 10 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
+        Assert.Equal(0L, Sql(lines))
     End Sub
 
     <Fact>

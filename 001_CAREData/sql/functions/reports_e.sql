@@ -302,3 +302,357 @@ LANGUAGE sql STABLE AS $$
       AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate")
     ORDER BY pg."ProgramName", sp."LastName", c."LastName", c."FirstName"
 $$;
+
+-- J240: the row of the voucher history reports (a type: the six groupings return the same columns).
+CREATE OR REPLACE VIEW "rpteVoucherHistoryRow" AS
+SELECT NULL::text AS "ProgramName",
+       NULL::timestamp AS "LedgerDate",
+       NULL::text AS "PaymentType",
+       NULL::text AS "RateType",
+       NULL::text AS "CareTime",
+       NULL::integer AS "CareTimeID",
+       NULL::numeric AS "Rate",
+       NULL::numeric AS "Units",
+       NULL::numeric AS "Total",
+       NULL::integer AS "FamilyID",
+       NULL::integer AS "ChildID",
+       NULL::timestamp AS "StartDate",
+       NULL::timestamp AS "StopDate",
+       NULL::text AS "ChildName",
+       NULL::numeric AS "ChildTotal",
+       NULL::timestamp AS "ReportDate",
+       NULL::numeric AS "ProviderTotal",
+       NULL::numeric AS "FamilyTotal",
+       NULL::integer AS "ProviderID",
+       NULL::text AS "ProviderName",
+       NULL::text AS "ProviderType",
+       NULL::text AS "TaxID",
+       NULL::text AS "ProviderAPID",
+       NULL::bigint AS "ChildCount",
+       NULL::integer AS "VoucherID",
+       NULL::integer AS "CheckNumber",
+       NULL::text AS "Payee",
+       NULL::text AS "PayWho",
+       NULL::integer AS "BatchID",
+       NULL::timestamp AS "BatchDate",
+       NULL::smallint AS "PayFamily",
+       NULL::integer AS "ProgramID",
+       NULL::text AS "ControlNumber",
+       NULL::text AS "PrimaryFirstName",
+       NULL::text AS "PrimaryLastName",
+       NULL::integer AS "ServiceMonth",
+       NULL::integer AS "ServiceYear",
+       NULL::timestamp AS "Cri_VoucherDateStart",
+       NULL::timestamp AS "Cri_VoucherDateStop",
+       NULL::text AS "Cri_ProgramID",
+       NULL::integer AS "Cri_FamilyID",
+       NULL::integer AS "Cri_VoucherIDStart",
+       NULL::integer AS "Cri_VoucherIDStop",
+       NULL::integer AS "Cri_ChildID",
+       NULL::integer AS "Cri_BatchIDStart",
+       NULL::integer AS "Cri_BatchIDStop",
+       NULL::integer AS "Cri_ProviderID",
+       NULL::timestamp AS "Cri_ServDateStart",
+       NULL::timestamp AS "Cri_ServDateStop",
+       NULL::text AS "Cri_PayeeStart",
+       NULL::text AS "Cri_PayeeStop",
+       NULL::timestamp AS "Cri_FiscalStart",
+       NULL::timestamp AS "Cri_FiscalStop",
+       NULL::integer AS "Cri_CheckStart",
+       NULL::integer AS "Cri_CheckStop",
+       NULL::text AS "Cri_SpecialistID",
+       NULL::text AS "Cri_ControlNumberStart",
+       NULL::text AS "Cri_ControlNumberStop",
+       NULL::text AS "Cri_ProgramGroup",
+       NULL::text AS "Cri_DivisionName",
+       NULL::text AS "Cri_ProviderType",
+       NULL::text AS "Cri_PaymentType",
+       NULL::text AS "Cri_ProviderAPID"
+LIMIT 0;
+
+-- J240: the provider payments (current or archived) of the fiscal year, up to the report date, within the criteria, with
+-- their totals by provider, family and child (a child's total in its service month for the child-month grouping).
+CREATE OR REPLACE FUNCTION "rpteVoucherHistory"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    WITH ap AS (
+        SELECT "LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "ProviderGarnishmentID", "StartDate",
+               "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID", "Void", "DirectDepositExport", "PayFamily", "CheckID"
+        FROM "tblAPLedger" WHERE coalesce("criDataSource", 1) <> 2
+        UNION ALL
+        SELECT "LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "ProviderGarnishmentID", "StartDate",
+               "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID", "Void", "DirectDepositExport", "PayFamily", "CheckID"
+        FROM "tarcAPLedger" WHERE "criDataSource" = 2),
+    r AS (
+        SELECT a.*, pg."ProgramName", pt."PaymentType", rt."RateType", ct."CareTime", c."LastName" || ', ' || c."FirstName" AS child, p."ProviderName",
+               ptp."ProviderType", p."TaxID", p."ProviderAPID", k."CheckNumber", f."PrimaryFirstName", f."PrimaryLastName",
+               CASE WHEN a."PayFamily" = 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" ELSE coalesce(p."PayeeName", p."ProviderName") END AS payee
+        FROM ap a
+        JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+        LEFT JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = a."ProgramID"
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = a."PaymentTypeID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = a."RateTypeID"
+        LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = a."CareTimeID"
+        LEFT JOIN "tlkpProviderType" ptp ON ptp."ProviderTypeID" = p."ProviderTypeID"
+        LEFT JOIN "tblCheck" k ON k."CheckID" = a."CheckID"
+        WHERE NOT a."Void" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID" OR f."FamilyID" IS NULL)
+          AND ("criReportDate" IS NULL OR a."LedgerDate" < "criReportDate" + interval '1 day')
+          AND ("dteProjectionStart" IS NULL OR a."StartDate" >= "dteProjectionStart") AND ("dteProjectionStop" IS NULL OR a."StartDate" <= "dteProjectionStop")
+          AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID") AND ("criProviderAPID" IS NULL OR p."ProviderAPID" = "criProviderAPID")
+          AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = a."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criFamilyID", 0) = 0 OR a."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID")
+          AND (coalesce("criBatchIDStart", 0) = 0 OR a."BatchID" >= "criBatchIDStart") AND (coalesce("criBatchIDStop", 0) = 0 OR a."BatchID" <= "criBatchIDStop")
+          AND (coalesce("criVoucherIDStart", 0) = 0 OR a."VoucherID" >= "criVoucherIDStart") AND (coalesce("criVoucherIDStop", 0) = 0 OR a."VoucherID" <= "criVoucherIDStop")
+          AND (coalesce("criCheckStart", 0) = 0 OR k."CheckNumber" >= "criCheckStart") AND (coalesce("criCheckStop", 0) = 0 OR k."CheckNumber" <= "criCheckStop")
+          AND (coalesce("criSpecialistID", 0) = 0 OR (SELECT "SpecialistID" FROM "rptbSpecialist"(a."FamilyID")) = "criSpecialistID")
+          AND (coalesce("criUserID", 0) = 0 OR a."UserID" = "criUserID") AND (coalesce("criPaymentTypeID", 0) = 0 OR a."PaymentTypeID" = "criPaymentTypeID")
+          AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+          AND (coalesce("criMethodOfPayment", 0) = 0 OR a."DirectDepositExport" = ("criMethodOfPayment" = 2))
+          AND ("criVoucherDateStart" IS NULL OR a."LedgerDate" >= "criVoucherDateStart") AND ("criVoucherDateStop" IS NULL OR a."LedgerDate" < "criVoucherDateStop" + interval '1 day')
+          AND ("criServDateStart" IS NULL OR a."StopDate" >= "criServDateStart") AND ("criServDateStop" IS NULL OR a."StartDate" <= "criServDateStop")
+          AND ("criControlNumberStart" IS NULL OR a."ControlNumber" >= "criControlNumberStart") AND ("criControlNumberStop" IS NULL OR a."ControlNumber" <= "criControlNumberStop")
+          AND NOT (coalesce("criExcludeGarnishments", false) AND a."ProviderGarnishmentID" IS NOT NULL))
+    SELECT r."ProgramName", r."LedgerDate", r."PaymentType", r."RateType", r."CareTime", r."CareTimeID", r."Rate", r."Units", r."Total", r."FamilyID", r."ChildID",
+           r."StartDate", r."StopDate", r.child,
+           sum(r."Total") OVER (PARTITION BY r."ChildID", CASE WHEN "criGrouping" = 5 THEN date_trunc('month', r."StartDate") END),
+           "criReportDate", sum(r."Total") OVER (PARTITION BY r."ProviderID"), sum(r."Total") OVER (PARTITION BY r."FamilyID"),
+           r."ProviderID", r."ProviderName", r."ProviderType", r."TaxID", r."ProviderAPID",
+           (SELECT count(DISTINCT x."ChildID") FROM r x WHERE x."ProviderID" = r."ProviderID"), r."VoucherID", r."CheckNumber", r.payee,
+           CASE WHEN r."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, r."BatchID", (SELECT min(x."LedgerDate") FROM r x WHERE x."BatchID" = r."BatchID"),
+           r."PayFamily", r."ProgramID", r."ControlNumber", r."PrimaryFirstName", r."PrimaryLastName",
+           extract(month FROM r."StartDate")::int, extract(year FROM r."StartDate")::int,
+           "criVoucherDateStart", "criVoucherDateStop", (SELECT "ProgramName" FROM "tblProgram" WHERE "ProgramID" = "criProgramID"), "criFamilyID"::int,
+           "criVoucherIDStart"::int, "criVoucherIDStop"::int, "criChildID"::int, "criBatchIDStart"::int, "criBatchIDStop"::int, "criProviderID"::int,
+           "criServDateStart", "criServDateStop", "criPayeeStart", "criPayeeStop", "dteProjectionStart", "dteProjectionStop", "criCheckStart"::int,
+           "criCheckStop"::int, (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpSpecialist" WHERE "SpecialistID" = "criSpecialistID"),
+           "criControlNumberStart", "criControlNumberStop", (SELECT "ProgramGroup" FROM "tlkpProgramGroup" WHERE "ProgramGroupID" = "criProgramGroupID"),
+           (SELECT "Division" FROM "tlkpDivision" WHERE "DivisionID" = "criDivisionID"),
+           (SELECT "ProviderType" FROM "tlkpProviderType" WHERE "ProviderTypeID" = "criProviderTypeID"),
+           (SELECT "PaymentType" FROM "tlkpPaymentType" WHERE "PaymentTypeID" = "criPaymentTypeID"), "criProviderAPID"
+    FROM r
+    WHERE ("criPayeeStart" IS NULL OR r.payee >= "criPayeeStart") AND ("criPayeeStop" IS NULL OR r.payee <= "criPayeeStop")
+$$;
+
+-- J240: the voucher history by provider.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProvider"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProviderName", "ProviderID", "ChildName", "StartDate"
+$$;
+
+-- J240: the voucher history by family.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByFamily"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "ChildName", "StartDate"
+$$;
+
+-- J240: the voucher history by program.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProgram"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProgramName", "ProviderName", "ChildName", "StartDate"
+$$;
+
+-- J240: the voucher history by payee.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByPayee"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "Payee", "ProviderID", "ChildName", "StartDate"
+$$;
+
+-- J240: the voucher history by child and month.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByChildMonth"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ChildName", "ChildID", "ServiceYear", "ServiceMonth", "StartDate"
+$$;
+
+-- J240: the voucher history by control number.
+CREATE OR REPLACE FUNCTION "srptVoucherHistoryByControlNumber"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criIncludeAllProgramActivity" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0, "criVoucherIDStart" double precision DEFAULT 0,
+    "criVoucherIDStop" double precision DEFAULT 0, "criCheckStart" double precision DEFAULT 0, "criCheckStop" double precision DEFAULT 0,
+    "criSpecialistID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criPaymentTypeID" double precision DEFAULT 0,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criGrouping" double precision DEFAULT 1,
+    "criVoucherDateStart" timestamp DEFAULT NULL, "criVoucherDateStop" timestamp DEFAULT NULL, "criServDateStart" timestamp DEFAULT NULL,
+    "criServDateStop" timestamp DEFAULT NULL, "criPayeeStart" text DEFAULT NULL, "criPayeeStop" text DEFAULT NULL,
+    "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
+RETURNS SETOF "rpteVoucherHistoryRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ControlNumber", "BatchID", "VoucherID", "ChildName"
+$$;
+
+-- J220: the schedule lines of a division in force on the date whose rate type is one of those checked (rate types 1
+-- hourly, 2 daily, 3 weekly, 4 monthly), grouped by provider (sort 1), specialist (2) or family (else).
+CREATE OR REPLACE FUNCTION "srptRateTypeException"("criDivisionID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criSpecialistID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criSortID" double precision DEFAULT 1,
+    "criHourly" boolean DEFAULT false, "criDaily" boolean DEFAULT false, "criWeekly" boolean DEFAULT false, "criMonthly" boolean DEFAULT false)
+RETURNS TABLE ("PaymentType" text, "RateType" text, "Hours" numeric, "WeeklyHours" numeric, "DaysPerWeek" integer, "ProgramID" integer,
+               "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean,
+               "GroupID" integer, "GroupName" text, "GroupLabel" text, "SortID" integer, "FamilyID" integer, "SpecialistName" text, "ChildID" integer,
+               "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp, "ProviderID" integer, "ProviderName" text,
+               "PrimaryLastName" text, "PrimaryFirstName" text, "LastName" text, "FirstName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x.* FROM (
+        SELECT pt."PaymentType", rt."RateType", d."Hours", d."WeeklyHours", NULL::int, d."ProgramID",
+               NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean,
+               CASE "criSortID" WHEN 1 THEN p."ProviderID" WHEN 2 THEN sp."SpecialistID" ELSE f."FamilyID" END AS gid,
+               CASE "criSortID" WHEN 1 THEN p."ProviderName" WHEN 2 THEN sp."LastName" || ', ' || sp."FirstName"
+                    ELSE f."PrimaryLastName" || ', ' || f."PrimaryFirstName" END AS gname,
+               CASE "criSortID" WHEN 1 THEN 'Provider' WHEN 2 THEN 'Specialist' ELSE 'Family' END, "criSortID"::int, f."FamilyID",
+               sp."FirstName" || ' ' || sp."LastName", c."ChildID", s."ScheduleID", s."StartDate", s."StopDate", p."ProviderID", p."ProviderName",
+               f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName"
+        FROM "tblSchedule" s
+        JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+        LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+          AND s."StartDate" <= coalesce("criEffectiveDate", current_date) AND coalesce(s."StopDate", coalesce("criEffectiveDate", current_date)) >= coalesce("criEffectiveDate", current_date)
+          AND ((d."RateTypeID" = 1 AND "criHourly") OR (d."RateTypeID" = 2 AND "criDaily") OR (d."RateTypeID" = 3 AND "criWeekly") OR (d."RateTypeID" = 4 AND "criMonthly"))) x
+    ORDER BY x.gname, x."LastName", x."FirstName", x."StartDate"
+$$;
+
+-- J224: the schedule lines of a division in force on the date whose rate is above the regional market rate (times its
+-- multiplier) as the schedule screen checks it ("Schedule_ValidateRMR"); comparison 1 keeps only the lines that have a
+-- market rate to compare with, else the lines with none are listed too.
+CREATE OR REPLACE FUNCTION "srptRMRException"("criDivisionID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criCompareRates" double precision DEFAULT 2)
+RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "PaymentType" text, "CareTime" text, "Rate" numeric,
+               "Multiplier" numeric, "RegionalMarketRate" numeric, "WeeklyHours" numeric, "RateType" text, "EveningWeekendPercent" numeric,
+               "Premium" boolean, "Weekend" boolean, "Evening" boolean, "FamilyID" integer, "SpecialistID" integer, "ChildID" integer, "ChildAge" integer,
+               "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "SeverelyHandicapped" boolean, "ProviderID" integer, "ProviderName" text,
+               "ProviderType" text, "PrimaryLastName" text, "PrimaryFirstName" text, "ChildLastName" text, "SpecialistFirstName" text,
+               "SpecialistLastName" text, "ChildFirstName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT s."StartDate", s."StopDate", s."ScheduleID", v."PaymentType", v."CareTime", v."Rate", v."RMRMultiplier", v."BaseRMR", v."WeeklyHours",
+           v."RateType", NULL::numeric, s."Premium", d."Weekend", d."Evening", f."FamilyID", sp."SpecialistID", c."ChildID",
+           extract(year FROM age(coalesce("criEffectiveDate", current_date), c."BirthDate"))::int, s."SpecialNeedsRMRMultiplier", NULL::boolean,
+           NULL::boolean, p."ProviderID", p."ProviderName", v."ProviderType", f."PrimaryLastName", f."PrimaryFirstName", c."LastName",
+           sp."FirstName", sp."LastName", c."FirstName"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    CROSS JOIN LATERAL "Schedule_ValidateRMR"(s."ScheduleID", c."ChildID", p."ProviderID", NULL, coalesce("criEffectiveDate", current_date)) v
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = v."ScheduleDetailID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
+      AND s."StartDate" <= coalesce("criEffectiveDate", current_date) AND coalesce(s."StopDate", coalesce("criEffectiveDate", current_date)) >= coalesce("criEffectiveDate", current_date)
+      AND ("criCompareRates" <> 1 OR v."BaseRMR" IS NOT NULL)
+    ORDER BY p."ProviderName", c."LastName", c."FirstName"
+$$;
+
+-- J213: the provider payments (current, or archived for data source 2) of a division for the statistical export, one
+-- comma-separated line each after a header line (the export joins a row's columns as they come): the provider, its
+-- type and ZIP code, the child's age at the service start, the program, the service month, the units and the amount,
+-- and, with IncludeFamilyFee, the family fees charged for the child in that month.
+CREATE OR REPLACE FUNCTION "srptProviderPaymentStatisticalExport"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criProviderTypeID" double precision DEFAULT 0,
+    "criChildAgeFrom" numeric DEFAULT NULL, "criChildAgeTo" numeric DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "criVoucherDateFrom" timestamp DEFAULT NULL, "criVoucherDateTo" timestamp DEFAULT NULL,
+    "criIncludeFamilyFee" boolean DEFAULT false)
+RETURNS TABLE ("Line" text)
+LANGUAGE sql STABLE AS $$
+    WITH ap AS (
+        SELECT "LedgerDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "Units", "Total", "Void" FROM "tblAPLedger" WHERE coalesce("criDataSource", 0) <> 2
+        UNION ALL
+        SELECT "LedgerDate", "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "Units", "Total", "Void" FROM "tarcAPLedger" WHERE "criDataSource" = 2),
+    r AS (
+        SELECT a.*, p."ProviderName", pt."ProviderType", p."ZipCode", pg."ProgramCode",
+               extract(year FROM age(a."StartDate", c."BirthDate")) AS childage
+        FROM ap a
+        JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+        JOIN "tblChild" c ON c."ChildID" = a."ChildID"
+        JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+        LEFT JOIN "tblProgram" pg ON pg."ProgramID" = a."ProgramID"
+        WHERE NOT a."Void" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = a."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+          AND ("criServiceDateFrom" IS NULL OR a."StartDate" >= "criServiceDateFrom") AND ("criServiceDateTo" IS NULL OR a."StartDate" <= "criServiceDateTo")
+          AND ("criVoucherDateFrom" IS NULL OR a."LedgerDate" >= "criVoucherDateFrom") AND ("criVoucherDateTo" IS NULL OR a."LedgerDate" < "criVoucherDateTo" + interval '1 day'))
+    SELECT line FROM (
+        SELECT 0 AS n, 'ProviderID,ProviderName,ProviderType,ZipCode,ChildID,ChildAge,Program,ServiceMonth,Units,Amount' ||
+               CASE WHEN "criIncludeFamilyFee" THEN ',FamilyFee' ELSE '' END AS line, NULL::text AS k
+        UNION ALL
+        SELECT 1, array_to_string(ARRAY[r."ProviderID"::text, '"' || r."ProviderName" || '"', r."ProviderType", r."ZipCode", r."ChildID"::text, r.childage::text,
+                                   r."ProgramCode", to_char(r."StartDate", 'MM/YYYY'), r."Units"::text, r."Total"::text], ',', '') ||
+               CASE WHEN "criIncludeFamilyFee" THEN ',' || coalesce((SELECT sum(ar."Total") FROM "tblARLedger" ar JOIN "tlkpTransactionType" tt ON tt."TransactionTypeID" = ar."TransactionTypeID"
+                   WHERE ar."ChildID" = r."ChildID" AND NOT ar."Void" AND ar."Total" > 0 AND date_trunc('month', ar."StartDate") = date_trunc('month', r."StartDate")), 0)
+               ELSE '' END, r."ProviderName" || r."ChildID" || r."StartDate"
+        FROM r
+        WHERE ("criChildAgeFrom" IS NULL OR r.childage >= "criChildAgeFrom") AND ("criChildAgeTo" IS NULL OR r.childage <= "criChildAgeTo")) x
+    ORDER BY n, k
+$$;

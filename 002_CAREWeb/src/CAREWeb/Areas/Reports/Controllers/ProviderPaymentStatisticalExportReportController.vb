@@ -61,7 +61,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         New SqlParameter("@criServiceDateTo", DefaultIfEmpty(FixDataType(form("ServiceDateTo"), SqlDbType.Date), DBNull.Value)),
         New SqlParameter("@criVoucherDateFrom", DefaultIfEmpty(FixDataType(form("VoucherDateFrom"), SqlDbType.Date), DBNull.Value)),
         New SqlParameter("@criVoucherDateTo", DefaultIfEmpty(FixDataType(form("VoucherDateTo"), SqlDbType.Date), DBNull.Value)),
-        New SqlParameter("@criIncludeFamilyFee", GetCheckboxValue("IncludeFamilyFee"))
+        New SqlParameter("@criIncludeFamilyFee", GetCheckboxValue(form("IncludeFamilyFee")))
       }
     End Function
 
