@@ -33,8 +33,8 @@ BEGIN
         "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
     SELECT '2026-04-02', NULL, 2, 7002, fam, kid, "ProgramID", sch, prov, '2026-03-01', '2026-03-31', pt, rt, ct, 321.09, 1, 321.09,
         false, 1, true, false, false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
-    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "IncomeTotal", "Size", "FamilyFeeType", "WaiveFee",
-        "WaiveFoodProgramEligibility", "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 2345.67, 3, 1, true, false, false);
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "IncomeTotal", "Size", "Rank", "FamilyFeeType", "WaiveFee",
+        "WaiveFoodProgramEligibility", "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 2345.67, 3, 2, 1, true, false, false);
     INSERT INTO "tblRateBook" ("ProviderID", "RateBookName") VALUES (prov, 'Book __T__') RETURNING "RateBookID" INTO rb;
     INSERT INTO "tlkpRateBookDetailDescription" ("RateBookDetailDescription", "FullFee", "PaymentTypeID") VALUES ('Toddler care __T__', false, pt)
         RETURNING "RateBookDetailDescriptionID" INTO dd;

@@ -77,6 +77,14 @@ Public Class ReportsETests
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=4", "Payee {T}|AP{T}|$1,234.56")>
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=6", "CN{T}|1234.5600")>
     <InlineData("RMRExceptionReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&RMRComparison=1", "Provider {T}|Kim Kid{T}|50.0000|11.2200")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=0", "Provider {T}|Room {T}|Kid{T}, Kim|Pat Fam{T}|Spring")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Kid{T}, Kim|2 Oak St , Town{T}, CA 95001")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kid{T}, Kim|Pat Fam{T}|1/1/2026")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Kid{T}, Kim|Pat Fam{T}|1/1/2026")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Kid{T}, Kim")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=5", "Kid{T}, Kim|{Fam}|P{T}")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=6", "Kid{T}, Kim|Room {T}|P{T}")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=7", "Kid{T}, Kim|Pat Fam{T}|{Kid}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -85,7 +93,8 @@ Public Class ReportsETests
     Public Sub J213_J243_CriteriaFormsOpen()
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
-                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport"}
+                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
+                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -112,6 +121,13 @@ Public Class ReportsETests
         Assert.Contains(",AMOUNT,FAMILYFEE", csv)
         Assert.Contains(line.ToUpper() & ",0", csv)
         Assert.DoesNotContain("FAMILYFEE", Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria))
+    End Sub
+
+    <Fact>
+    Public Sub J217_RankExportHoldsTheRankedFamiliesInTheRankRange()
+        Dim criteria = "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&isExcelExport=1&RankStart="
+        Assert.Contains(Fill("2,{Fam},Fam{T},Pat,2345.6700,3,1/1/2026,{Kid},Kid{T},Kim,3/1/2022,"), Report("/Reports/RankReport/DisplayReport", criteria & "2"))
+        Assert.DoesNotContain("Kid" & T, Report("/Reports/RankReport/DisplayReport", criteria & "3"))
     End Sub
 
     <Fact>

@@ -656,3 +656,152 @@ LANGUAGE sql STABLE AS $$
         WHERE ("criChildAgeFrom" IS NULL OR r.childage >= "criChildAgeFrom") AND ("criChildAgeTo" IS NULL OR r.childage <= "criChildAgeTo")) x
     ORDER BY n, k
 $$;
+
+-- J217: the families ranked (priority list) on an income history effective in the dates, with their children and the
+-- provider and classroom of their schedules, filtered on income (up to), family size, child age in years and rank.
+CREATE OR REPLACE FUNCTION "srptRankDataExport"("criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criChildID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
+    "criProgramGroupID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criIncome" numeric DEFAULT 0,
+    "criFamilySize" double precision DEFAULT 0, "criAgeStart" double precision DEFAULT 0, "criAgeStop" double precision DEFAULT 0,
+    "criRankStart" double precision DEFAULT 0, "criRankStop" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Rank" smallint, "FamilyID" integer, "PrimaryLastName" text, "PrimaryFirstName" text, "IncomeTotal" numeric, "FamilySize" smallint,
+               "EffectiveDate" timestamp, "ChildID" integer, "ChildLastName" text, "ChildFirstName" text, "BirthDate" timestamp, "ChildAge" integer,
+               "ProviderName" text, "ClassName" text, "ProgramName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT h."Rank", f."FamilyID", f."PrimaryLastName", f."PrimaryFirstName", h."IncomeTotal", h."Size", h."EffectiveDate", c."ChildID", c."LastName",
+           c."FirstName", c."BirthDate", extract(year FROM age(coalesce("criStopDate", current_date), c."BirthDate"))::int, p."ProviderName", cl."ClassName",
+           pg."ProgramName"
+    FROM "tblFamily" f
+    JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID"
+                    AND ("criStartDate" IS NULL OR x."EffectiveDate" >= "criStartDate") AND ("criStopDate" IS NULL OR x."EffectiveDate" <= "criStopDate")
+                  ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" ORDER BY s."StartDate" DESC LIMIT 1) s ON true
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") pg ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criProgramID", 0) = 0 AND coalesce("criProgramGroupID", 0) = 0 OR "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID"))
+      AND (coalesce("criIncome", 0) = 0 OR h."IncomeTotal" <= "criIncome") AND (coalesce("criFamilySize", 0) = 0 OR h."Size" = "criFamilySize")
+      AND (coalesce("criAgeStart", 0) = 0 OR extract(year FROM age(coalesce("criStopDate", current_date), c."BirthDate")) >= "criAgeStart")
+      AND (coalesce("criAgeStop", 0) = 0 OR extract(year FROM age(coalesce("criStopDate", current_date), c."BirthDate")) <= "criAgeStop")
+      AND (coalesce("criRankStart", 0) = 0 OR h."Rank" >= "criRankStart") AND (coalesce("criRankStop", 0) = 0 OR h."Rank" <= "criRankStop")
+    ORDER BY h."Rank", f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName"
+$$;
+
+-- J225: the row of the roster reports (a type: the roster procedures return the same columns).
+CREATE OR REPLACE VIEW "rpteRosterRow" AS
+SELECT NULL::text AS "ChildName",
+       NULL::timestamp AS "BirthDate",
+       NULL::text AS "ParentName",
+       NULL::timestamp AS "StopDate",
+       NULL::timestamp AS "StartDate",
+       NULL::text AS "PrimaryHomePhone",
+       NULL::integer AS "ChildID",
+       NULL::timestamp AS "WeekStart",
+       NULL::text AS "ProviderName",
+       NULL::text AS "Semester",
+       NULL::integer AS "SemesterYear",
+       NULL::timestamp AS "WeekStop",
+       NULL::integer AS "ClassroomID",
+       NULL::text AS "Classname",
+       NULL::text AS "Address1",
+       NULL::text AS "Address2",
+       NULL::text AS "City",
+       NULL::text AS "State",
+       NULL::text AS "ZipCode",
+       NULL::bigint AS "Counter",
+       NULL::text AS "PrimaryEmailAddress",
+       NULL::text AS "SecondaryEmailAddress",
+       NULL::text AS "ParentName2",
+       NULL::text AS "PrimaryCellPhone",
+       NULL::text AS "SecondarycellPhone",
+       NULL::integer AS "ProviderID",
+       NULL::text AS "PrimaryWorkPhone",
+       NULL::text AS "SecondaryWorkPhone",
+       NULL::text AS "PrimaryWorkPhoneExtension",
+       NULL::text AS "SecondaryWorkPhoneExtension",
+       NULL::boolean AS "Monday",
+       NULL::boolean AS "Tuesday",
+       NULL::boolean AS "Wednesday",
+       NULL::boolean AS "Thursday",
+       NULL::boolean AS "Friday",
+       NULL::boolean AS "Saturday",
+       NULL::boolean AS "Sunday",
+       NULL::text AS "ProgramCode",
+       NULL::text AS "ProgramCodeStr",
+       NULL::integer AS "FamilyID",
+       NULL::text AS "AgencyName",
+       NULL::text AS "FinalID",
+       NULL::text AS "ChildGradeLevel",
+       NULL::text AS "PrimaryEmail",
+       NULL::text AS "ChildCaseNumber",
+       NULL::text AS "PrimaryParentName"
+LIMIT 0;
+
+-- J225: the children scheduled at the providers (agency-owned centers: 1, the others: 2, else all) in the dates, with their
+-- family's addresses and phones, the week the dates begin, and the number of the child within its provider; sorted by
+-- child name (1) or birth date (else). A grade level (0 = every one) narrows the children.
+CREATE OR REPLACE FUNCTION "srptRoster"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criGradeLevelID" double precision DEFAULT 0)
+RETURNS SETOF "rpteRosterRow"
+LANGUAGE sql STABLE AS $$
+    SELECT c."LastName" || ', ' || c."FirstName", c."BirthDate", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", s."StopDate", s."StartDate",
+           f."PrimaryHomePhone", c."ChildID", date_trunc('week', "criStartDate"), p."ProviderName",
+           CASE WHEN extract(month FROM "criStartDate") < 7 THEN 'Spring' ELSE 'Fall' END, extract(year FROM "criStartDate")::int,
+           date_trunc('week', "criStartDate") + interval '4 days', cl."ClassroomID", cl."ClassName", f."Address1", f."Address2", f."City", f."State", f."ZipCode",
+           row_number() OVER (PARTITION BY p."ProviderID" ORDER BY c."LastName", c."FirstName", c."ChildID"), f."PrimaryEmailAddress", f."SecondaryEmailAddress",
+           f."SecondaryFirstName" || ' ' || f."SecondaryLastName", f."PrimaryCellPhone", f."SecondaryCellPhone", p."ProviderID", f."PrimaryWorkPhone",
+           f."SecondaryWorkPhone", f."PrimaryWorkPhoneExtension", f."SecondaryWorkPhoneExtension",
+           NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean,
+           pg."ProgramCode", pg."ProgramCode", f."FamilyID", (SELECT "AgencyName" FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1), c."ChildID"::text,
+           gl."GradeLevel", f."PrimaryEmailAddress", c."CaseNumber", f."PrimaryFirstName" || ' ' || f."PrimaryLastName"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN "tlkpGradeLevel" gl ON gl."GradeLevelID" = c."GradeLevelID"
+    LEFT JOIN LATERAL "rptbScheduleProgram"(s."ScheduleID") pg ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
+      AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID") AND (coalesce("criGradeLevelID", 0) = 0 OR c."GradeLevelID" = "criGradeLevelID")
+      AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate")
+    ORDER BY p."ProviderName", cl."ClassName", CASE WHEN "criSortChild" = 1 THEN c."LastName" || ', ' || c."FirstName" END, c."BirthDate", c."ChildID"
+$$;
+
+-- J225: the roster of the MimeNo layout (the same children).
+CREATE OR REPLACE FUNCTION "srptRoster_MimeNo"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0)
+RETURNS SETOF "rpteRosterRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10)
+$$;
+
+-- J225: the roster of the FENRONOR layouts (the same children).
+CREATE OR REPLACE FUNCTION "srptRoster_FENRONOR"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0)
+RETURNS SETOF "rpteRosterRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10)
+$$;
+
+-- J225: the roster by grade level (the same children).
+CREATE OR REPLACE FUNCTION "srptRoster_FENRONOR_GradeLevel"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criGradeLevelID" double precision DEFAULT 0)
+RETURNS SETOF "rpteRosterRow"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11)
+$$;
