@@ -1,8 +1,8 @@
 -- Rows for the report tests of ReportsETests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
 -- voided payment, a waived-fee income history, a rate book with a rate to age 4, regional market rates below the schedule's rate, a school
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
--- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, and the export
--- date of its payment.
+-- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
+-- date of its payment, and a family (red-flag), child and provider status.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -20,7 +20,8 @@ BEGIN
         ['tblRateBookDetail', 'RateBookDetailID'], ['tblRateBookDetailRate', 'RateBookDetailRateID'], ['tlkpRMRDescription', 'RMRDescriptionID'],
         ['tlkpRegionalMarketRate', 'RegionalMarketRateID'], ['tlkpGroup', 'GroupID'], ['tlnkSecurity', 'SecurityID'],
         ['tlnkFamilySecurity', 'FamlySecurityID'], ['tlnkProviderSecurity', 'ProviderSecurityID'],
-        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tlkpStatus', 'StatusID'], ['tlkpChildStatus', 'ChildStatusID'],
+        ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -67,4 +68,12 @@ BEGIN
         "TrustlineResultsID" = rt, "TrustlineResultsDate" = '2026-02-07',
         "TrustlineSpecialistID" = (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__') WHERE "ProviderID" = prov;
     UPDATE "tblAPLedger" SET "ExportDate" = '2026-03-07' WHERE "ProviderID" = prov AND "Exported";
+    INSERT INTO "tlkpStatus" ("Status", "RedFlag", "StatusInactive") VALUES ('Moving __T__', true, false) RETURNING "StatusID" INTO rt;
+    INSERT INTO "tlnkFamilyStatus" ("FamilyID", "StatusID", "StatusStartDate", "StatusMemo") VALUES (fam, rt, '2026-02-01', 'Memo fam __T__');
+    INSERT INTO "tlkpChildStatus" ("ChildStatus", "ChildStatusRedFlag", "ChildStatusInactive") VALUES ('Waiting __T__', false, false) RETURNING "ChildStatusID" INTO rt;
+    INSERT INTO "tlnkChildStatus" ("ChildStatusID", "ChildID", "StatusID", "StatusStartDate", "StatusMemo")
+        SELECT coalesce(max("ChildStatusID"), 0) + 1, kid, rt, '2026-02-01', 'Memo kid __T__' FROM "tlnkChildStatus";
+    INSERT INTO "tlkpProviderStatus" ("ProviderStatus", "ProviderStatusRedFlag", "ProviderStatusInactive") VALUES ('Review __T__', false, false) RETURNING "ProviderStatusID" INTO rt;
+    INSERT INTO "tlnkProviderStatus" ("ProviderStatusID", "ProviderID", "StatusID", "StatusStartDate", "StatusMemo")
+        SELECT coalesce(max("ProviderStatusID"), 0) + 1, prov, rt, '2026-02-01', 'Memo prov __T__' FROM "tlnkProviderStatus";
 END $$;

@@ -85,6 +85,10 @@ Public Class ReportsETests
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=5", "Kid{T}, Kim|{Fam}|P{T}")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=6", "Kid{T}, Kim|Room {T}|P{T}")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=7", "Kid{T}, Kim|Pat Fam{T}|{Kid}")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Pat Fam{T}|Moving {T}|Memo fam {T}|Yes")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kim Kid{T}|Waiting {T}|Memo kid {T}|No")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Provider {T}|Review {T}|Memo prov {T}")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Provider {T}|Kid{T}, Kim|Pat Fam{T}|40.0000")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -94,7 +98,7 @@ Public Class ReportsETests
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
-                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport"}
+                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -146,6 +150,17 @@ Public Class ReportsETests
         Assert.Equal(1L, Sql(lines))
         Sql("UPDATE ""tblScheduleDetail"" SET ""FullTimeRate"" = 10 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
         Assert.Equal(0L, Sql(lines))
+    End Sub
+
+    <Fact>
+    Public Sub StatusNotesTakeTheRedFlagChoice()
+        ' The family's status is red-flagged, the child's is not: 0 leaves red flags out, 1 keeps only them.
+        Dim family = "SELECT count(*) FROM ""srptFamilyStatus""(NULL, {0}, '2026-02-01', '2026-02-28', 0, NULL, false, " & Fam & ")"
+        Dim child = "SELECT count(*) FROM ""srptChildStatus""(NULL, {0}, '2026-02-01', '2026-02-28', 0, NULL, false, " & Kid & ")"
+        Assert.Equal(0L, Sql(String.Format(family, 0)))
+        Assert.Equal(1L, Sql(String.Format(family, 1)))
+        Assert.Equal(1L, Sql(String.Format(child, 0)))
+        Assert.Equal(0L, Sql(String.Format(child, 1)))
     End Sub
 
     <Fact>

@@ -805,3 +805,112 @@ RETURNS SETOF "rpteRosterRow"
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11)
 $$;
+
+-- J233: whether a status passes the status list (comma-separated IDs, none = all) and the red-flag choice (0 leaves the
+-- red-flag statuses out, 1 keeps only them, else all).
+CREATE OR REPLACE FUNCTION "rpteStatusPasses"(id integer, redflag boolean, ids text, flags double precision)
+RETURNS boolean
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT (coalesce(ids, '') = '' OR id::text = ANY (string_to_array(replace(ids, ' ', ''), ',')))
+       AND CASE flags WHEN 0 THEN NOT coalesce(redflag, false) WHEN 1 THEN coalesce(redflag, false) ELSE true END
+$$;
+
+-- J233: the family statuses (with memo) in force in the dates, grouped by specialist (SortBySpecialist) or status; sorted by
+-- family name (SortBy 1) or status start date.
+CREATE OR REPLACE FUNCTION "srptFamilyStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" text DEFAULT NULL, "criSortBySpecialist" boolean DEFAULT false, "criFamilyID" double precision DEFAULT 0,
+    "criSortBy" double precision DEFAULT 1)
+RETURNS TABLE ("RedFlag" text, "StatusStartDate" timestamp, "Status" text, "StatusMemo" text, "StatusStopDate" timestamp, "FamilyID" integer,
+               "GroupName" text, "PrimaryLastName" text, "PrimaryFirstName" text, "SpecialistFirstName" text, "SpecialistLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN st."RedFlag" THEN 'Yes' ELSE 'No' END, fs."StatusStartDate", st."Status", fs."StatusMemo", fs."StatusStopDate", f."FamilyID",
+           CASE WHEN "criSortBySpecialist" THEN sp."LastName" || ', ' || sp."FirstName" ELSE st."Status" END, f."PrimaryLastName", f."PrimaryFirstName",
+           sp."FirstName", sp."LastName"
+    FROM "tlnkFamilyStatus" fs
+    JOIN "tlkpStatus" st ON st."StatusID" = fs."StatusID"
+    JOIN "tblFamily" f ON f."FamilyID" = fs."FamilyID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    WHERE "rpteStatusPasses"(st."StatusID", st."RedFlag", "criStatusID", "criRedFlagEntries")
+      AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND ("criStopDate" IS NULL OR fs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(fs."StatusStopDate", "criStartDate") >= "criStartDate")
+    ORDER BY 7, CASE WHEN "criSortBy" = 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" END, fs."StatusStartDate"
+$$;
+
+-- J233: the child statuses in force in the dates, as the family ones.
+CREATE OR REPLACE FUNCTION "srptChildStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" text DEFAULT NULL, "criSortBySpecialist" boolean DEFAULT false, "criChildID" double precision DEFAULT 0,
+    "criSortBy" double precision DEFAULT 1)
+RETURNS TABLE ("StatusStartDate" timestamp, "ChildStatus" text, "StatusMemo" text, "StatusStopDate" timestamp, "RedFlag" text, "ChildID" integer,
+               "GroupName" text, "BirthDate" timestamp, "LastName" text, "FirstName" text, "SpecialistFirstName" text, "SpecialistLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT cs."StatusStartDate", st."ChildStatus", cs."StatusMemo", cs."StatusStopDate", CASE WHEN st."ChildStatusRedFlag" THEN 'Yes' ELSE 'No' END, c."ChildID",
+           CASE WHEN "criSortBySpecialist" THEN sp."LastName" || ', ' || sp."FirstName" ELSE st."ChildStatus" END, c."BirthDate", c."LastName", c."FirstName",
+           sp."FirstName", sp."LastName"
+    FROM "tlnkChildStatus" cs
+    JOIN "tlkpChildStatus" st ON st."ChildStatusID" = cs."StatusID"
+    JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    WHERE "rpteStatusPasses"(st."ChildStatusID", st."ChildStatusRedFlag", "criStatusID", "criRedFlagEntries")
+      AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND ("criStopDate" IS NULL OR cs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(cs."StatusStopDate", "criStartDate") >= "criStartDate")
+    ORDER BY 7, CASE WHEN "criSortBy" = 1 THEN c."LastName" || ', ' || c."FirstName" END, cs."StatusStartDate"
+$$;
+
+-- J233: the provider statuses in force in the dates, grouped by status.
+CREATE OR REPLACE FUNCTION "srptProviderStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
+    "criSortBy" double precision DEFAULT 1)
+RETURNS TABLE ("StatusStartDate" timestamp, "ProviderStatus" text, "StatusMemo" text, "StatusStopDate" timestamp, "RedFlag" text,
+               "ProviderID" integer, "ProviderName" text, "GroupName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT ps."StatusStartDate", st."ProviderStatus", ps."StatusMemo", ps."StatusStopDate", CASE WHEN st."ProviderStatusRedFlag" THEN 'Yes' ELSE 'No' END, p."ProviderID", p."ProviderName",
+           st."ProviderStatus"
+    FROM "tlnkProviderStatus" ps
+    JOIN "tlkpProviderStatus" st ON st."ProviderStatusID" = ps."StatusID"
+    JOIN "tblProvider" p ON p."ProviderID" = ps."ProviderID"
+    WHERE "rpteStatusPasses"(st."ProviderStatusID", st."ProviderStatusRedFlag", "criStatusID", "criRedFlagEntries")
+      AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND ("criStopDate" IS NULL OR ps."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(ps."StatusStopDate", "criStartDate") >= "criStartDate")
+    ORDER BY 8, CASE WHEN "criSortBy" = 1 THEN p."ProviderName" END, ps."StatusStartDate"
+$$;
+
+-- J233: the children with a child status in force in the dates and their schedules in the dates (the roster by status),
+-- with the family's fee and the schedule's rates and hours; a
+-- schedule on a full-fee rate is a private family's (1).
+CREATE OR REPLACE FUNCTION "srptRosterByStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criSpecialistID" text DEFAULT NULL, "criChildID" double precision DEFAULT 0)
+RETURNS TABLE ("FullTimeFee" numeric, "FullFeeRateRegular" numeric, "PartTimeFee" numeric, "FoodProgramEligibilityStatus" text, "StartDate" timestamp,
+               "StopDate" timestamp, "ChildID" integer, "BirthDate" timestamp, "SSN" text, "FamilyID" integer, "NeedStatusCodes" text,
+               "EligibilityCodes" text, "HoursRegular" numeric, "HoursVacation" numeric, "MissingData" text, "SSNConsent" boolean,
+               "FullFeeRateVacation" numeric, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "PrivateFamily" integer,
+               "FirstName" text, "LastName" text, "PrimaryFirstName" text, "PrimaryLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID")
+           d."FullTimeCoPay", d."FullFeeRate", d."PartTimeCoPay", NULL::text, s."StartDate", s."StopDate", c."ChildID", c."BirthDate", NULL::text,
+           f."FamilyID", NULL::text, NULL::text, s."WeeklyHoursRegular", s."WeeklyHoursVacation", NULL::text, f."SSNConsent", NULL::numeric,
+           p."ProviderID", p."ProviderName", cl."ClassroomID", cl."ClassName", CASE WHEN dd."FullFee" THEN 1 ELSE 0 END, c."FirstName", c."LastName", f."PrimaryFirstName",
+           f."PrimaryLastName"
+    FROM "tlnkChildStatus" cs
+    JOIN "tlkpChildStatus" st ON st."ChildStatusID" = cs."StatusID"
+    JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblSchedule" s ON s."ChildID" = c."ChildID" AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate")
+         AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate")
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    LEFT JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tblRateBookDetail" rbd ON rbd."RateBookDetailID" = d."RateBookDetailID"
+    LEFT JOIN "tlkpRateBookDetailDescription" dd ON dd."RateBookDetailDescriptionID" = rbd."RateBookDetailDescriptionID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    WHERE "rpteStatusPasses"(st."ChildStatusID", st."ChildStatusRedFlag", "criStatusID", "criRedFlagEntries")
+      AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
+      AND ("criStopDate" IS NULL OR cs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(cs."StatusStopDate", "criStartDate") >= "criStartDate")
+    ORDER BY c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID"
+$$;
