@@ -2,7 +2,8 @@
 -- voided payment, a waived-fee income history, a rate book with a rate to age 4, regional market rates below the schedule's rate, a school
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
 -- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
--- date of its payment, and a family (red-flag), child and provider status.
+-- date of its payment, a family (red-flag), child and provider status, and two
+-- requests for documentation, one of a letter template.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -21,7 +22,9 @@ BEGIN
         ['tlkpRegionalMarketRate', 'RegionalMarketRateID'], ['tlkpGroup', 'GroupID'], ['tlnkSecurity', 'SecurityID'],
         ['tlnkFamilySecurity', 'FamlySecurityID'], ['tlnkProviderSecurity', 'ProviderSecurityID'],
         ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tlkpStatus', 'StatusID'], ['tlkpChildStatus', 'ChildStatusID'],
-        ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
+        ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
+        ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -76,4 +79,12 @@ BEGIN
     INSERT INTO "tlkpProviderStatus" ("ProviderStatus", "ProviderStatusRedFlag", "ProviderStatusInactive") VALUES ('Review __T__', false, false) RETURNING "ProviderStatusID" INTO rt;
     INSERT INTO "tlnkProviderStatus" ("ProviderStatusID", "ProviderID", "StatusID", "StatusStartDate", "StatusMemo")
         SELECT coalesce(max("ProviderStatusID"), 0) + 1, prov, rt, '2026-02-01', 'Memo prov __T__' FROM "tlnkProviderStatus";
+    INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID")
+        VALUES (prov, '2026-02-01', '2026-02-15', 'Request __T__', 1, 1) RETURNING "ProviderRequestDocumentationID" INTO rt;
+    INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocument") VALUES ('License __T__') RETURNING "ProviderRequiredDocumentID" INTO ct;
+    INSERT INTO "tlnkProviderRequestDocumentationDetail" ("ProviderRequestDocumentationID", "ProviderRequiredDocumentID") VALUES (rt, ct);
+    INSERT INTO "tlkpProviderNOATemplate" ("NOA", "NOATermination", "Certificate", "RequestForDocumentation", "Spanish", "NOAText", "Letter")
+        VALUES (false, false, false, true, false, 'Please call us __T__', true) RETURNING "ProviderNOATemplateID" INTO ct;
+    INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID", "TemplateID")
+        VALUES (prov, '2026-02-01', '2026-02-15', 'Letter __T__', 1, 1, ct);
 END $$;

@@ -35,7 +35,7 @@ Public Class ReportsETests
         End Using
     End Function
 
-    ''' <summary>Opens the form, then posts it ("A=1&amp;B=2", with {T}, {Fam}, {Kid}, {Prov}, {Book}, {Obj} filled in); the file's text.</summary>
+    ''' <summary>Opens the form, then posts it ("A=1&amp;B=2", with {T}, {Fam}, {Kid}, {Prov}, {Book}, {Obj}, {Request}, {Letter} filled in); the file's text.</summary>
     Private Function Report(path As String, form As String) As String
         Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
         Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, Fill(form)))
@@ -43,6 +43,9 @@ Public Class ReportsETests
 
     Private Function Fill(s As String) As String
         If s.Contains("{Book}") Then s = s.Replace("{Book}", Sql("SELECT ""RateBookID"" FROM ""tblRateBook"" WHERE ""RateBookName"" = 'Book " & T & "'").ToString())
+        For Each notes In {"Request", "Letter"}
+            If s.Contains("{" & notes & "}") Then s = s.Replace("{" & notes & "}", Sql("SELECT ""ProviderRequestDocumentationID"" FROM ""tlnkProviderRequestDocumentation"" WHERE ""Notes"" = '" & notes & " " & T & "'").ToString())
+        Next
         If s.Contains("{Obj}") Then s = s.Replace("{Obj}", Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""ObjectName"" = 'ObjA" & T & "'").ToString())
         Return s.Replace("{T}", T).Replace("{Fam}", Fam.ToString()).Replace("{Kid}", Kid.ToString()).Replace("{Prov}", Prov.ToString())
     End Function
@@ -89,6 +92,10 @@ Public Class ReportsETests
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kim Kid{T}|Waiting {T}|Memo kid {T}|No")>
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Provider {T}|Review {T}|Memo prov {T}")>
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Provider {T}|Kid{T}, Kim|Pat Fam{T}|40.0000")>
+    <InlineData("ProviderReport/DisplayReport", "DivisionID=1&ProgramID=0&ProviderID={Prov}&OnHold=2&Purge=2&SpanishSpeaking=2&DirectDeposit=2&AgencyOwnedCenter=2&Denied=2&Address=1&SortBy=1&ReportFormat=1", "Provider {T}|99-{T}|AP{T}|Payee {T}|Review {T}")>
+    <InlineData("ProviderReport/DisplayReport", "DivisionID=1&ProgramID=0&ProviderID={Prov}&OnHold=2&Purge=2&SpanishSpeaking=2&DirectDeposit=2&AgencyOwnedCenter=2&Denied=2&Address=1&SortBy=1&ReportFormat=2", "Provider {T}|1 Main St|Town{T} CA 95000")>
+    <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Request}", "Provider {T}|Request {T}|License {T}")>
+    <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Letter}", "Dear Provider {T}:|Please call us {T}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -98,7 +105,8 @@ Public Class ReportsETests
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
-                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport"}
+                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
+                          "ProviderRequestForDocumentationReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub

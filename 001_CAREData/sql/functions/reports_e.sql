@@ -914,3 +914,140 @@ LANGUAGE sql STABLE AS $$
       AND ("criStopDate" IS NULL OR cs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(cs."StatusStopDate", "criStartDate") >= "criStartDate")
     ORDER BY c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID"
 $$;
+
+-- J215: a yes/no criterion (1 yes, 0 no, else either) on a flag.
+CREATE OR REPLACE FUNCTION "rpteYesNo"(flag boolean, choice double precision)
+RETURNS boolean
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT coalesce(choice, 2) NOT IN (0, 1) OR coalesce(flag, false) = (choice = 1)
+$$;
+
+-- J215: the providers within the criteria (the report, or its mailing labels), at their main address (UseMainAddress 1)
+-- or mailing address, with their latest status, sorted by name (1), ZIP code (2) or ID (else).
+CREATE OR REPLACE FUNCTION "srptProvider"("criProviderID" double precision DEFAULT 0, "criProviderNameStart" text DEFAULT NULL,
+    "criProviderNameStop" text DEFAULT NULL, "criProviderStatusID" text DEFAULT NULL, "criProviderStatusStartDate" timestamp DEFAULT NULL,
+    "criProviderStatusStopDate" timestamp DEFAULT NULL, "criProviderTypeID" double precision DEFAULT 0, "criZipCodeStart" text DEFAULT NULL,
+    "criZipCodeStop" text DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criOnHold" double precision DEFAULT 2, "criPurge" double precision DEFAULT 2, "criSpanishSpeaking" double precision DEFAULT 2,
+    "criDirectDeposit" double precision DEFAULT 2, "criAgencyOwnedCenter" double precision DEFAULT 2, "criUseMainAddress" double precision DEFAULT 1,
+    "criSortBy" double precision DEFAULT 1, "criInactive" double precision DEFAULT 2, "criFamilySpecialistID" double precision DEFAULT 0,
+    "criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criZipCodeGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criEffectiveDateFrom" timestamp DEFAULT NULL, "criEffectiveDateTo" timestamp DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT 1, "criProviderLanguageID" double precision DEFAULT 0, "criServiceStartDate" timestamp DEFAULT NULL,
+    "criServiceStopDate" timestamp DEFAULT NULL, "criProviderSpecialistID" double precision DEFAULT 0, "criPaymentTechnicianID" double precision DEFAULT 0,
+    "criAccreditationStatusID" double precision DEFAULT 0, "criQRISParticipationStatusID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderName" text, "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "ProviderStatus" text,
+               "Cri_ProviderID" integer, "Cri_ProviderNameRange" text, "Cri_ProviderType" text, "Cri_ZipCodeRange" text, "Cri_ContractDateRange" text,
+               "Cri_OnHold" text, "Cri_SpanishSpeaking" text, "Cri_AgencyOwnedCenter" text, "Cri_PrintAddress" text, "Cri_SortOrder" text, "Cri_Purge" text,
+               "Cri_ProviderStatus" text, "Cri_FamilySpecialistName" text, "Cri_Denied" text, "Cri_DivisionName" text, "Cri_ProgramName" text,
+               "Cri_EffectiveDateRange" text, "Cri_ProviderLanguage" text, "Cri_ServiceDateRange" text, "Cri_StatusDateRange" text,
+               "Cri_ProviderSpecialistName" text, "Cri_ProgramGroupName" text, "Cri_AccrediationStatus" text, "Cri_QRISParticipationStatus" text,
+               "Cri_DirectDeposit" text, "SortValue" text, "ProviderType" text, "ProviderID" integer, "TaxID" text, "ContractDate" timestamp,
+               "PUrge" boolean, "HoldPayments" boolean, "AgencyOwnedCenter" boolean, "SpanishSpeaking" boolean, "LicenseNoFCC" text,
+               "LicenseNoSchoolAge" text, "LicenseNoPreSchool" text, "LicenseNoInfant" text, "ProviderAPID" text, "ProviderLanguage" text, "Phone" text,
+               "PayeeName" text, "Email" text, "AccreditationStatus" text, "QRISParticipation" text, "DirectDeposit" boolean, "SpecialistName" text,
+               "CellPhone" text, "Cri_PaymentTechnician" text, "PaymentTechnician" text, "ServiceStartDate" timestamp, "ServiceStopDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderName", CASE WHEN "criUseMainAddress" = 1 THEN p."Address1" ELSE coalesce(p."MailAddress1", p."Address1") END,
+           CASE WHEN "criUseMainAddress" = 1 THEN p."Address2" ELSE coalesce(p."MailAddress2", p."Address2") END,
+           CASE WHEN "criUseMainAddress" = 1 THEN p."City" ELSE coalesce(p."MailCity", p."City") END,
+           CASE WHEN "criUseMainAddress" = 1 THEN p."State" ELSE coalesce(p."MailState", p."State") END,
+           CASE WHEN "criUseMainAddress" = 1 THEN p."ZipCode" ELSE coalesce(p."MailZipCode", p."ZipCode") END,
+           (SELECT st."ProviderStatus" FROM "tlnkProviderStatus" ps JOIN "tlkpProviderStatus" st ON st."ProviderStatusID" = ps."StatusID"
+            WHERE ps."ProviderID" = p."ProviderID" ORDER BY ps."StatusStartDate" DESC LIMIT 1),
+           nullif("criProviderID", 0)::int, "criProviderNameStart" || ' - ' || "criProviderNameStop",
+           (SELECT "ProviderType" FROM "tlkpProviderType" WHERE "ProviderTypeID" = "criProviderTypeID"), "criZipCodeStart" || ' - ' || "criZipCodeStop",
+           to_char("criStartDate", 'MM/DD/YYYY') || ' - ' || to_char("criStopDate", 'MM/DD/YYYY'),
+           NULL::text, NULL::text, NULL::text, CASE WHEN "criUseMainAddress" = 1 THEN 'Main' ELSE 'Mailing' END,
+           CASE "criSortBy" WHEN 1 THEN 'Name' WHEN 2 THEN 'ZIP code' ELSE 'ID' END, NULL::text, "criProviderStatusID",
+           (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpSpecialist" WHERE "SpecialistID" = "criFamilySpecialistID"), NULL::text,
+           (SELECT "Division" FROM "tlkpDivision" WHERE "DivisionID" = "criDivisionID"), (SELECT "ProgramName" FROM "tblProgram" WHERE "ProgramID" = "criProgramID"),
+           to_char("criEffectiveDateFrom", 'MM/DD/YYYY') || ' - ' || to_char("criEffectiveDateTo", 'MM/DD/YYYY'),
+           (SELECT "NativeLanguage" FROM "tlkpNativeLanguage" WHERE "NativeLanguageID" = "criProviderLanguageID"),
+           to_char("criServiceStartDate", 'MM/DD/YYYY') || ' - ' || to_char("criServiceStopDate", 'MM/DD/YYYY'),
+           to_char("criProviderStatusStartDate", 'MM/DD/YYYY') || ' - ' || to_char("criProviderStatusStopDate", 'MM/DD/YYYY'),
+           (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpSpecialist" WHERE "SpecialistID" = "criProviderSpecialistID"),
+           (SELECT "ProgramGroup" FROM "tlkpProgramGroup" WHERE "ProgramGroupID" = "criProgramGroupID"),
+           (SELECT "Description" FROM "tlkpAccreditation" WHERE "ID" = "criAccreditationStatusID"),
+           (SELECT "Description" FROM "tlkpQRISParticipation" WHERE "ID" = "criQRISParticipationStatusID"), NULL::text,
+           CASE "criSortBy" WHEN 1 THEN p."ProviderName" WHEN 2 THEN p."ZipCode" ELSE lpad(p."ProviderID"::text, 10, '0') END,
+           pt."ProviderType", p."ProviderID", p."TaxID", p."ContractDate", p."Purge", p."HoldPayments", p."AgencyOwnedCenter", p."SpanishSpeaking",
+           p."LicenseNoFCC", p."LicenseNoSchool", p."LicenseNoPreSchool", p."LicenseNoInfant", p."ProviderAPID", nl."NativeLanguage", p."Phone",
+           p."PayeeName", p."Email", ac."Description", q."Description", p."DirectDeposit", sp."FirstName" || ' ' || sp."LastName", p."CellPhone",
+           (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpUser" WHERE "UserID" = "criPaymentTechnicianID"), tu."FirstName" || ' ' || tu."LastName",
+           p."ServiceStartDate", p."ServiceStopDate"
+    FROM "tblProvider" p
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = p."NativeLanguageID"
+    LEFT JOIN "tlkpAccreditation" ac ON ac."ID" = p."AccreditationStatusID"
+    LEFT JOIN "tlkpQRISParticipation" q ON q."ID" = p."QRISParticipationID"
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = p."ProviderSpecialistID"
+    LEFT JOIN "tlkpUser" tu ON tu."UserID" = p."PaymentTechnician"
+    WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND ("criProviderNameStart" IS NULL OR p."ProviderName" >= "criProviderNameStart") AND ("criProviderNameStop" IS NULL OR p."ProviderName" <= "criProviderNameStop" || 'zzz')
+      AND (coalesce("criProviderStatusID", '') = '' OR EXISTS (SELECT 1 FROM "tlnkProviderStatus" ps WHERE ps."ProviderID" = p."ProviderID"
+             AND ps."StatusID"::text = ANY (string_to_array(replace("criProviderStatusID", ' ', ''), ','))
+             AND ("criProviderStatusStopDate" IS NULL OR ps."StatusStartDate" <= "criProviderStatusStopDate")
+             AND ("criProviderStatusStartDate" IS NULL OR coalesce(ps."StatusStopDate", "criProviderStatusStartDate") >= "criProviderStatusStartDate")))
+      AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+      AND ("criZipCodeStart" IS NULL OR p."ZipCode" >= "criZipCodeStart") AND ("criZipCodeStop" IS NULL OR p."ZipCode" <= "criZipCodeStop")
+      AND ("criStartDate" IS NULL OR p."ContractDate" >= "criStartDate") AND ("criStopDate" IS NULL OR p."ContractDate" <= "criStopDate")
+      AND "rpteYesNo"(p."HoldPayments", "criOnHold") AND "rpteYesNo"(p."Purge", "criPurge") AND "rpteYesNo"(p."SpanishSpeaking", "criSpanishSpeaking")
+      AND "rpteYesNo"(p."DirectDeposit", "criDirectDeposit") AND "rpteYesNo"(p."AgencyOwnedCenter", "criAgencyOwnedCenter") AND "rpteYesNo"(p."Denied", "criInactive")
+      AND (coalesce("criFamilySpecialistID", 0) = 0 AND coalesce("criDivisionID", 0) = 0 AND coalesce("criProgramID", 0) = 0 AND coalesce("criProgramGroupID", 0) = 0
+           AND "criEffectiveDateFrom" IS NULL AND "criEffectiveDateTo" IS NULL
+           OR EXISTS (SELECT 1 FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+                      WHERE s."ProviderID" = p."ProviderID" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+                        AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID")
+                        AND (coalesce("criFamilySpecialistID", 0) = 0 OR (SELECT "SpecialistID" FROM "rptbSpecialist"(f."FamilyID")) = "criFamilySpecialistID")
+                        AND ("criEffectiveDateTo" IS NULL OR s."StartDate" <= "criEffectiveDateTo")
+                        AND ("criEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", "criEffectiveDateFrom") >= "criEffectiveDateFrom")))
+      AND (coalesce("criZipCodeGroupID", 0) = 0 OR p."ZipCode" IN (SELECT z."ZipCode" FROM "tlnkZipCodeGroupZip" z WHERE z."ZipCodeGroupID" = "criZipCodeGroupID"))
+      AND (coalesce("criProviderLanguageID", 0) = 0 OR p."NativeLanguageID" = "criProviderLanguageID")
+      AND ("criServiceStartDate" IS NULL OR p."ServiceStartDate" >= "criServiceStartDate") AND ("criServiceStopDate" IS NULL OR p."ServiceStopDate" <= "criServiceStopDate")
+      AND (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
+      AND (coalesce("criAccreditationStatusID", 0) = 0 OR p."AccreditationStatusID" = "criAccreditationStatusID")
+      AND (coalesce("criQRISParticipationStatusID", 0) = 0 OR p."QRISParticipationID" = "criQRISParticipationStatusID")
+    ORDER BY 33, p."ProviderName"
+$$;
+
+-- J216: a provider's request for documentation, with the agency's letterhead (shared by the request and the letter).
+CREATE OR REPLACE FUNCTION "rpteProviderRequest"(id double precision)
+RETURNS TABLE (r "tlnkProviderRequestDocumentation", p "tblProvider", a "tblAgency", "ProviderType" text, "SpecialistName" text, "Template" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r, p, (SELECT a FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1), pt."ProviderType", u."FirstName" || ' ' || u."LastName", t."NOAText"
+    FROM "tlnkProviderRequestDocumentation" r
+    JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
+    LEFT JOIN "tlkpProviderNOATemplate" t ON t."ProviderNOATemplateID" = r."TemplateID"
+    WHERE r."ProviderRequestDocumentationID" = id
+$$;
+
+-- J216: the documents a request asks the provider for, a line each.
+CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation_Provider"("criProviderRequestDocumentationID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderRequiredDocument" text, "EffectiveDate" timestamp, "ProviderName" text, "ProviderID" integer, "ProviderType" text, "Notes" text,
+               "AgencyName" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
+               "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocument", (x.r)."EffectiveDate", (x.p)."ProviderName", (x.p)."ProviderID", x."ProviderType", (x.r)."Notes", (x.a)."AgencyName",
+           (x.p)."Address1", (x.p)."Address2", (x.p)."City", (x.p)."State", (x.p)."ZipCode", (x.a)."Address1", (x.a)."City" || ', ' || (x.a)."State",
+           (x.a)."ZipCode", (x.a)."Phone", NULL::bytea
+    FROM "rpteProviderRequest"("criProviderRequestDocumentationID") x
+    LEFT JOIN "tlnkProviderRequestDocumentationDetail" dd ON dd."ProviderRequestDocumentationID" = (x.r)."ProviderRequestDocumentationID"
+    LEFT JOIN "tlkpProviderRequiredDocument" d ON d."ProviderRequiredDocumentID" = dd."ProviderRequiredDocumentID"
+    ORDER BY d."ProviderRequiredDocument"
+$$;
+
+-- J216: the letter of a request whose template is a letter: the template's text (else the request's notes) to the provider.
+CREATE OR REPLACE FUNCTION "srptProviderLetter"("criProviderRequestDocumentationID" double precision DEFAULT 0)
+RETURNS TABLE ("Notes" text, "ProviderName" text, "GreetingHeader" text, "AgencyName" text, "AgencyPhone" text, "AgencyStreetAddress" text,
+               "SpecialistName" text, "SpecialistTitle" text, "AgencyCityState" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "AgencyZipCode" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(x."Template", (x.r)."Notes"), (x.p)."ProviderName", 'Dear ' || (x.p)."ProviderName" || ':', (x.a)."AgencyName", (x.a)."Phone",
+           (x.a)."Address1", x."SpecialistName", NULL::text, (x.a)."City" || ', ' || (x.a)."State", (x.p)."Address1", (x.p)."Address2", (x.p)."City",
+           (x.p)."State", (x.p)."ZipCode", (x.a)."ZipCode", NULL::bytea
+    FROM "rpteProviderRequest"("criProviderRequestDocumentationID") x
+$$;

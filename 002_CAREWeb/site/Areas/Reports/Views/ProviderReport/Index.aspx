@@ -1,0 +1,5 @@
+<%@ Page Title="Provider" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Provider</h2>
+    <% Html.RenderPartial("ReportCriteria", "DisplayReport ReportFormat=1:Provider_report|2:Mailing_labels DivisionID ProgramGroupID ProgramID ProviderID ProviderNameStart ProviderNameStop ProviderStatusIDs ProviderStatusStartDate ProviderStatusStopDate ProviderTypeID ZipCodeGroupID ZipCodeStart ZipCodeStop StartDate StopDate EffectiveDateFrom EffectiveDateTo ServiceStartDate ServiceStopDate OnHold=2:All|1:Yes|0:No Purge=2:All|1:Yes|0:No SpanishSpeaking=2:All|1:Yes|0:No DirectDeposit=2:All|1:Yes|0:No AgencyOwnedCenter=2:All|1:Yes|0:No Denied=2:All|1:Yes|0:No Address=1:Main|0:Mailing SortBy=1:Name|2:ZIP_code|3:ID FamilySpecialistID ProviderSpecialistID PaymentTechnicianID ProviderLanguageID AccreditationStatusID QRISParticipationStatusID ShowCriteria? isExcelExport*1:Excel_landscape|2:Excel_portrait") %>
+</asp:Content>
