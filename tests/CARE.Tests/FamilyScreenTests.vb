@@ -94,6 +94,8 @@ Public Class FamilyScreenTests
     <InlineData("ATSLogins", "/CaseManagement/Family/{0}/ATSLogin/", "Login", "Password|pw123456|PinCode|1234|FirstName|Ann|LastName|Ats")>
     <InlineData("CalWORKsHistory", "/CaseManagement/FamilyCalWORKsHistory/", "ChangeNotes", "ST101Date|02/01/2026")>
     <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
+    <InlineData("Employment", "/CaseManagement/FamilyEmployment/", "CompanyName", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
+    <InlineData("School", "/CaseManagement/FamilySchool/", "Name", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
@@ -192,5 +194,112 @@ Public Class FamilyScreenTests
         Assert.Contains("Stop date must be on or after start date.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "02/01/2026", "StopDate", "01/01/2026"))
         Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
+    End Sub
+
+    ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>
+    <Fact>
+    Public Sub ReminderIsAddedChangedAndDeleted()
+        Dim id = AddFamily("Rem" & TestData.UniqueText())
+        Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
+        Assert.Contains("name=""SubmitFromAdd"" value=""True""", add)
+        Dim text = "Reminder " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", text, "ComplianceEntry", "false", "SelectTasks", ""}
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Create", fields.Concat({"SubmitFromAdd", "True"}).ToArray())
+        Dim reminderID = CInt(Sql("SELECT ""FamilyReminderID"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+
+        fields(5) = text & " changed"
+        Assert.Contains("The reminder was successfully updated!", Site.Post("/CaseManagement/Family/" & id & "/Reminders/Update/" & reminderID, fields.Concat({"SubmitFromAdd", "False"}).ToArray()))
+        Assert.Contains(text & " changed", Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Delete/" & reminderID)
+        Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
+    End Sub
+
+    ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of
+    ''' family records (HF1 the family, HF2 its eligibilities) in the layout the import reads.</summary>
+    <Fact>
+    Public Sub CareRecordsExportListsTheFamily()
+        Dim lastName = "Exp" & TestData.UniqueText()
+        Dim id = AddFamily(lastName)
+        Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Export eligibility', 'EX') RETURNING ""EligibilityID"""))
+        Site.Post("/CaseManagement/Family/" & id & "/Eligibility/Create", "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Assert.Contains("name=""Export"" value=""true""", Site.GetPage("/CaseManagement/ImportExportCARERecords"))
+
+        Dim file = Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", "0", "ProgramGroupID", "0", "StartDate", "", "StopDate", "")
+        Dim family = file.Split({vbCrLf, vbLf}, StringSplitOptions.None).Single(Function(l) l.Contains("," & lastName.ToUpper() & ","))
+        Assert.StartsWith("HF1," & id & ",", family)
+        Assert.Equal(60, family.Split(","c).Length)
+        Assert.Contains("HF2," & id & "," & eligibility, file)
+    End Sub
+
+    ''' <summary>The case file's own tabs save their fields: CalWORKs dates, the family fee's payment plan date and the
+    ''' social worker (created on the first save).</summary>
+    <Fact>
+    Public Sub CaseFileTabsSaveTheirFields()
+        Dim id = AddFamily("Tab" & TestData.UniqueText())
+        Dim cw = Site.Post("/CaseManagement/Family/UpdateCalWorks/" & id, "OnAid", "true", "CashAidTermDate", "06/30/2026")
+        Assert.Contains("value=""6/30/2026""", cw)
+        Site.Post("/CaseManagement/Family/UpdateFamilyFee/" & id, "PaymentPlanDate", "04/01/2026")
+        Assert.Contains("value=""4/1/2026""", Site.GetPage("/CaseManagement/Family/FamilyFee/" & id))
+        Dim worker = "Worker " & TestData.UniqueText()
+        Site.Post("/CaseManagement/Family/UpdateSocialWorker/" & id, "Name", worker, "Phone", "555-123-4567", "DCFS", "false", "FosterCare", "false")
+        Dim page = Site.GetPage("/CaseManagement/Family/SocialWorker/" & id)
+        Assert.Contains("value=""" & worker & """", page)
+        Assert.Contains("value=""5551234567""", page)
+    End Sub
+
+    ''' <summary>A compliance with its chosen task and a review reminder, added from the compliance Add page: listed on the
+    ''' family's compliance tab, the task marked complete (today), the due date changed, and both deleted.</summary>
+    <Fact>
+    Public Sub ComplianceWithTasksAndReminderIsAddedCompletedAndDeleted()
+        Dim id = AddFamily("Cmp" & TestData.UniqueText())
+        Dim taskName = "Task " & TestData.UniqueText()
+        Dim task = CInt(Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('" & taskName & "', true, false, false) RETURNING ""ComplianceTaskID"""))
+        Dim path = "/CaseManagement/Family/" & id & "/Compliance/"
+        Assert.Contains("name=""AllowedFamilyCompliances"" value=""" & task & """", Site.GetPage(path & "Add"))
+        Site.Post(path & "Create", "DueDate", "05/01/2026", "SpecialistID", "", "AllowedFamilyCompliances", task.ToString(), task.ToString(), "pay stubs")
+        Dim memo = "Review " & TestData.UniqueText()
+        Site.Post(path & "CreateReminder", "ReviewDate", "06/01/2026", "ReviewMemo", memo, "CompletionDate", "", "SpecialistID", "")
+        Dim tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
+        Assert.Contains(taskName, tab)
+        Assert.Contains(memo, tab)
+
+        Dim complianceID = CInt(Sql("SELECT ""FamilyComplianceID"" FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = " & id))
+        Dim taskID = CInt(Sql("SELECT ""FamilyComplianceTaskID"" FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID))
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", Site.Post("/CaseManagement/Family/" & id & "/Reminders/" & complianceID & "/Tasks/MarkComplete?familyComplianceTaskID=" & taskID))
+        Assert.Contains("value=""05/15/2026""", Site.Post(path & "Update?ID=" & complianceID, "DueDate", "05/15/2026", "SpecialistID", ""))
+        Assert.Contains("(done " & Date.Today.ToShortDateString() & ")", Site.GetPage("/CaseManagement/Family/Compliance/" & id))
+
+        Assert.Equal("Done" & id, Site.Post(path & "Delete?ID=" & complianceID))
+        Dim reminderID = Sql("SELECT ""FamilyReviewID"" FROM ""tlnkFamilyReviewDate"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Equal("Done" & id, Site.Post(path & "DeleteReminder?ID=" & reminderID))
+        tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
+        Assert.DoesNotContain(taskName, tab)
+        Assert.DoesNotContain(memo, tab)
+    End Sub
+
+    ''' <summary>A service need from its own form: Employment posted as 1 with a contact and a week schedule of one day
+    ''' line; changed to a school need, then deleted.</summary>
+    <Fact>
+    Public Sub ServiceNeedIsSavedWithItsContactAndSchedule()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING;
+             INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID"""))
+        Dim id = AddFamily("Need" & TestData.UniqueText())
+        Assert.Contains("name=""Employment"" value=""1""", Site.GetPage("/CaseManagement/FamilyServiceNeed/Add?parentId=" & id))
+        Dim name = "Acme " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name,
+                      "ContactRowCount", "1", "ContactName1", "Boss Bob", "ContactTypeID1", "1", "PhoneNumber1", "5551112222", "HasSchedule", "1", "EffectiveDate", "01/05/2026",
+                      "WeeklyHoursTotal", "40", "RowCount", "1", "Hours1", "8", "StartTime1", "08:00", "StopTime1", "16:00", "Monday1", "true"}
+        Assert.Contains("The need status record was successfully created.", Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, fields))
+        Dim needID = CInt(Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id & " AND ""Employment"" AND NOT ""School"""))
+        Assert.Equal("Boss Bob", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
+        Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
+        Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+
+        Site.Post("/CaseManagement/FamilyServiceNeed/Update/" & needID & "?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name)
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeed"" WHERE ""FamilyServiceNeedID"" = " & needID & " AND ""School"" AND NOT ""Employment""")))
+        Site.Post("/CaseManagement/FamilyServiceNeed/Delete/" & needID & "?parentId=" & id)
+        Assert.DoesNotContain(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
     End Sub
 End Class

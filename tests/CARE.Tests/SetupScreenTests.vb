@@ -39,7 +39,7 @@ Public Class SetupScreenTests
     <InlineData("Employer")>
     <InlineData("Ethnicity")>
     <InlineData("FamilyFeeDescription")>
-    <InlineData("FamilyFeeSchedule")>
+    <InlineData("FamilyFeeSchedule", "FamilyFeeDescription")>
     <InlineData("FamilyMember")>
     <InlineData("FamilyNOACategory")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
@@ -99,11 +99,20 @@ Public Class SetupScreenTests
     <InlineData("VendorType")>
     <InlineData("ZipCodeGroup")>
     <InlineData("ZipCodeGroupZipCode")>
-    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String)
+    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing)
         Dim path = "/Setup/" & screen
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
         Dim add = Site.GetPage(path & "/Add")
-        Dim created = Site.Post(FormAction(add), Filled(add, tag, tag))
+        Dim fields = Filled(add, tag, tag)
+        Dim parentId As String = Nothing
+        If parent IsNot Nothing Then
+            ' A row that the screen lists only with its parent (joined in the list's query) gets a new parent row.
+            Dim parentAdd = Site.GetPage("/Setup/" & parent & "/Add")
+            Dim parentCreated = Site.Post(FormAction(parentAdd), Filled(parentAdd, tag, tag))
+            parentId = Regex.Match(parentCreated, "/Setup/" & parent & "/Edit/(\d+)\?").Groups(1).Value
+            fields(Array.IndexOf(fields, parent & "ID") + 1) = parentId
+        End If
+        Dim created = Site.Post(FormAction(add), fields)
         Dim id = Regex.Match(created, path & "/Edit/(\d+)\?").Groups(1).Value
         Assert.True(id <> "", "Create did not show the new row: " & created)
         Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(path))
@@ -116,6 +125,7 @@ Public Class SetupScreenTests
 
         Assert.Contains("successfully deleted", Site.Post(path & "/Delete/" & id))
         Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(path))
+        If parent IsNot Nothing Then Site.Post("/Setup/" & parent & "/Delete/" & parentId)
     End Sub
 
     <Fact>
@@ -158,6 +168,49 @@ Public Class SetupScreenTests
             Assert.DoesNotContain("<td>4321.0000</td>", Site.GetPage("/Setup/Rank/ListByEffectiveDate?EffectiveDate=" & effective.ToString("MM/dd/yyyy")))
         Next
     End Sub
+
+    <Fact>
+    Public Sub AgencyIsAddedGivenALogoEditedAndDeleted()
+        Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
+        PostWithFiles("/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
+        Dim id = Regex.Match(Site.GetPage("/Setup/Agency"), "<td>" & name & "</td>.*?/Setup/Agency/Edit/(\d+)\?", RegexOptions.Singleline).Groups(1).Value
+        Assert.Contains("No logo is stored.", Site.GetPage("/Setup/Agency/Edit/" & id))
+
+        ' Update saves the uploaded logo for the agency (SaveLogo), and DeleteLogo clears it.
+        PostWithFiles("/Setup/Agency/Update/" & id, "logo", "AgencyID", id, "Name", name & "E", "Inactive", "false")
+        Dim edit = Site.GetPage("/Setup/Agency/Edit/" & id)
+        Assert.Contains("value=""" & name & "E""", edit)
+        Assert.Contains("A logo is stored.", edit)
+        Site.Post("/Setup/Agency/DeleteLogo", "FileName", "Filepath", "AgencyID", id)
+        Assert.Contains("No logo is stored.", Site.GetPage("/Setup/Agency/Edit/" & id))
+
+        Assert.Contains("successfully deleted", Site.Post("/Setup/Agency/Delete/" & id))
+    End Sub
+
+    ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) and no signatures.</summary>
+    Private Function PostWithFiles(path As String, logo As String, ParamArray fields As String()) As String
+        Dim boundary = "care" & Guid.NewGuid().ToString("N")
+        Dim body As New System.Text.StringBuilder
+        For i = 0 To fields.Length - 2 Step 2
+            body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fields(i) & """" & vbCrLf & vbCrLf & fields(i + 1) & vbCrLf)
+        Next
+        For Each slot In {"Filepath", "Signature1", "Signature2"}
+            Dim content = If(slot = "Filepath", logo, Nothing)
+            body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & slot & """; filename=""" & If(content Is Nothing, "", "logo.png") & """" & vbCrLf & "Content-Type: image/png" & vbCrLf & vbCrLf & content & vbCrLf)
+        Next
+        body.Append("--" & boundary & "--" & vbCrLf)
+        Dim request = CType(WebRequest.Create("http://127.0.0.1:" & SiteFixture.Port & path), HttpWebRequest)
+        request.CookieContainer = Site.Cookies
+        request.Method = "POST"
+        request.ContentType = "multipart/form-data; boundary=" & boundary
+        Dim bytes = System.Text.Encoding.UTF8.GetBytes(body.ToString())
+        Using stream = request.GetRequestStream()
+            stream.Write(bytes, 0, bytes.Length)
+        End Using
+        Using response = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
 
     ''' <summary>The form's action, where its fields are posted.</summary>
     Private Shared Function FormAction(page As String) As String

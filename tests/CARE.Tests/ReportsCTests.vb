@@ -1,0 +1,233 @@
+Imports System.IO
+Imports System.Text
+Imports CAREData
+Imports OfficeOpenXml
+
+''' <summary>
+''' Report jobs J151–J180 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' rows (ReportsCData.sql, under a unique tag) back from the file that comes back (the PDF stand-in writes each text
+''' as "(text) Tj"); then the calculations that the report procedures carry.
+''' </summary>
+<Collection("Site")>
+Public Class ReportsCTests
+    Private ReadOnly Site As SiteFixture
+    Private ReadOnly T As String = "C" & Guid.NewGuid().ToString("N").Substring(0, 7)
+    Private ReadOnly Prov, Fam, Kid, Grp, Voucher As Integer
+
+    Public Sub New(site As SiteFixture)
+        Me.Site = site
+        Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", "ReportsCData.sql")).Replace("__T__", T))
+        Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
+        Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+        Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
+        Grp = Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = 'Group " & T & "'")
+        Voucher = Sql("SELECT ""VoucherID"" FROM ""tblAPLedger"" WHERE ""ControlNumber"" = 'CN" & T & "'")
+    End Sub
+
+    ''' <summary>Runs SQL on the test database; the first column of the first row.</summary>
+    Private Shared Function Sql(text As String) As Object
+        Dim connection As String
+        Using e As New CAREEntities()
+            connection = CType(e.Connection, System.Data.Entity.Core.EntityClient.EntityConnection).StoreConnection.ConnectionString
+        End Using
+        Using cn As New Npgsql.NpgsqlConnection(connection), cmd As New Npgsql.NpgsqlCommand(text, cn)
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Opens a report's criteria form, posts it; the file's text.</summary>
+    Private Function Report(path As String, ParamArray fields As String()) As String
+        Assert.Contains("<form", Site.GetPage(path.Substring(0, path.LastIndexOf("/"c))))
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
+    End Function
+
+    ''' <summary>Posts a report's criteria with no criteria page before it (reached from another screen, or a page that sets no security object).</summary>
+    Private Function Post(path As String, ParamArray fields As String()) As String
+        Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
+    End Function
+
+    Private Shared Sub AssertPdf(file As String, ParamArray texts As String())
+        Assert.Contains("%PDF", file)
+        For Each s In texts
+            Assert.Contains("(" & s & ")", file)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J165_J180_DivisionListings()
+        AssertPdf(Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "1"), "Fam" & T & ", Pat", "Program " & T)
+        ' The division criterion is passed on: no family of ours in division 2.
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "2"))
+        AssertPdf(Report("/Reports/HourlyFTRateReport/DisplayReport", "DivisionID", "1"), "Pat Fam" & T, "987.6500")
+    End Sub
+
+    <Fact>
+    Public Sub J178_GroupRightsAndUsers()
+        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
+        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
+                  "User" & T & ", Una", "u" & T, "Inactive")
+        Assert.DoesNotContain("u" & T, Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
+    End Sub
+
+    <Fact>
+    Public Sub J174_FixedPaymentSummary()
+        AssertPdf(Report("/Reports/FixedPaymentSummaryReport/DisplayReport", "Year", "2026", "Month", "3", "ProgramGroupID", "0", "ProgramID", "0"),
+                  "Kid" & T & ", Kim", "AP" & T, "Monthly", "321.4500")
+        ' Ended in June: not in force in July.
+        Assert.DoesNotContain("AP" & T, Report("/Reports/FixedPaymentSummaryReport/DisplayReport", "Year", "2026", "Month", "7"))
+    End Sub
+
+    <Fact>
+    Public Sub J172_J173_FiscalExportAndTransfer()
+        Dim v = Voucher.ToString()
+        AssertPdf(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
+                         "VoucherIDTo", v, "StartDate", "03/01/2026", "StopDate", "03/31/2026"),
+                  "March, 2026 for FY 2026", "Provider " & T, "Kid" & T & ", Kim", "Moved " & T, "300.0000", "1234.5600", v)
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1",
+                        "StartDate", "03/31/2026", "StopDate", "03/01/2026"))
+        ' The transfer total is the voucher less February's family fees (billed twice): 1234.56 - 300.
+        AssertPdf(Report("/Reports/FiscalTransferByVoucherExportMonthSummaryReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
+                         "VoucherIDTo", v, "TransferDateFrom", "04/01/2026", "TransferDateTo", "04/30/2026"),
+                  "Program " & T, "Moved " & T, "934.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J177_FoodProgramSnackSheet()
+        AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
+    End Sub
+    <Fact>
+    Public Sub J161_NOATemplateListing()
+        AssertPdf(Post("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
+    End Sub
+
+    <Fact>
+    Public Sub J152_J154_FeeReceiptAndRegister()
+        AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
+                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT")
+        ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
+        AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
+                       "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),
+                  "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")
+    End Sub
+
+    <Theory>
+    <InlineData("FamilyFeesByClassroomReport")>
+    <InlineData("FamilyFeeSummaryByClassroomReport")>
+    Public Sub J155_J157_FeesByClassroomWithDuplicates(controller As String)
+        ' February billed on two invoices: both marked, the repeat taken back out (375.50 less 150).
+        AssertPdf(Report("/Reports/" & controller & "/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "DataSource", "1",
+                         "StartDate", "01/01/2026", "StopDate", "12/31/2026"),
+                  "Room " & T, "Kid" & T & ", Kim", "*", "375.5000", "-150.0000", "225.5000")
+    End Sub
+
+    <Fact>
+    Public Sub J158_FeeTaxCertificate()
+        ' The receipts applied in the year: 61 and 62.
+        AssertPdf(Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "01/01/2026",
+                         "StopDate", "12/31/2026", "FamilyTermShow", "2"), "Pat Fam" & T, "2 Oak St", "123.0000")
+        Assert.Contains("The effective stop date cannot occur before the effective start date.", Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport",
+                        "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026", "FamilyTermShow", "2"))
+    End Sub
+
+    <Fact>
+    Public Sub J179_HourlyChildCount()
+        ' Scheduled 8:00 to 16:00: counted in the half hours from 8:00 through 15:30 of each weekday.
+        Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                          "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
+        AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
+        Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" + ""_1600"" + ""_730"" " &
+                                 "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+    <Fact>
+    Public Sub J162_PaymentPlanQueue()
+        Dim plan = Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""Description"" = 'Plan " & T & "'")
+        AssertPdf(Report("/Reports/FamilyPaymentPlanReport/DisplayReport", "ID", plan.ToString()), "PAYMENT PLAN REQUEST", "Pat Fam" & T, "225.5000",
+                  "02/01/2026 - 02/28/2026", "150.0000")
+    End Sub
+    <Fact>
+    Public Sub J151_FeeListingAndExport()
+        Dim criteria = {"DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "0", "FamilyStatusID", "0"}
+        ' Size 3 and 4321 of income fall on the schedule's row from 4000: 12.34 full time.
+        AssertPdf(Report("/Reports/FamilyFeeListingReport/DisplayReport", criteria.Concat({"ShowScheduleData", "true"}).ToArray()),
+                  "Pat Fam" & T, "$4,321.00", "$12.34", "Not billed", "Provider " & T, "P" & T)
+        ' Only the billed families: ours has no fee in January.
+        Assert.DoesNotContain("Pat Fam" & T, Report("/Reports/FamilyFeeListingReport/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026",
+                              "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "1", "FamilyStatusID", "0"))
+        Using book As New ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/FamilyFeeListingReport/ExportReport", SiteFixture.Form(criteria))))
+            Dim cells = book.Workbook.Worksheets.First().Cells.Select(Function(c) c.Text).ToList()
+            Assert.Contains("Pat Fam" & T, cells)
+            Assert.Contains("$12.34", cells)
+        End Using
+    End Sub
+    <Fact>
+    Public Sub J163_RecertificationDue()
+        Dim criteria = {"DivisionID", "1", "StartDate", "12/01/2026", "StopDate", "12/31/2026", "SortBy", "1", "ChildTerminationStatus", "0",
+                        "AgencyOwnedCenter", "2", "Language", "2", "ShowChildren", "true", "ShowSchedules", "true", "ShowPrimarySpecialist", "1"}
+        ' Certified to December 31st; form status 0 asks for the families not terminated.
+        AssertPdf(Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "0"}).ToArray()),
+                  Fam & " - Fam" & T & ", Pat", Kid & " - Kid" & T & ", Kim", "Provider " & T)
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "1"}).ToArray()))
+    End Sub
+    <Fact>
+    Public Sub J159_FamilyIntake()
+        Dim type = Sql("SELECT ""IntakeTransactionTypeID"" FROM ""tlkpIntakeTransactionType"" WHERE ""IntakeTransactionType"" = 'Intake " & T & "'")
+        Assert.Contains("Intake " & T, Site.GetPage("/Reports/FamilyIntakeReport/Criteria/" & Fam))
+        ' Born March 1st 2022: four on the intake date, three the day before.
+        Dim file = Post("/Reports/FamilyIntakeReport/DisplayReport", "FamilyID", Fam.ToString(), "ProviderID", Prov.ToString(), "TransactionTypeID", type.ToString(),
+                        "IntakeDate", "03/01/2026", "AuthorizationDueDate", "03/15/2026")
+        AssertPdf(file, "Intake " & T, "Pat Fam" & T, "Provider " & T, "Kim Kid" & T, "4")
+        Assert.Equal(3, Sql("SELECT ""ChildAge"" FROM ""srptFamilyIntake""(" & Prov & ", " & Fam & ", 0, false, false, '2026-02-28')"))
+    End Sub
+    <Fact>
+    Public Sub J176_FoodProgramEligibilityAndHeader()
+        Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3", "AgencyOwnedCenter", "1", "SortBy", "1",
+                        "AgencyName_Report", "Sponsor " & T}
+        ' The family is on cash aid: categorically free.
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
+        ' Off cash aid, 4321 for three falls in the reduced band.
+        Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam)
+        Assert.Equal(1, Sql("SELECT ""Reduced"" FROM ""srptFoodProgramEligibility""(1, " & Prov & ", 0, '2026-03-01', '2026-03-31', 1, 1, 1)"))
+        Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
+        Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
+    End Sub
+    <Fact>
+    Public Sub J153_FeeProjectionProcessAndReport()
+        Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}
+        Assert.Contains("<form", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
+        Site.Post("/Reports/FamilyFeeProjectionReport/ProcessProjection", criteria)
+        ' January to June 2026 at 12.34 a weekday (22, 20, 22, 22, 21 and 22 days); February and March were billed
+        ' (300 and 75.50), so the revised projection is those plus January, April, May and June projected.
+        AssertPdf(Report("/Reports/FamilyFeeProjectionReport/DisplayReport", criteria), "Program " & T, "Fam" & T & ", Pat", "$271.48", "$246.80",
+                  "$1,591.86", "$375.50", "$1,449.08")
+        Assert.Contains("""success"":0", Site.GetPage("/Reports/FamilyFeeProjectionReport/ProjectionProcessCancel"))
+    End Sub
+    <Fact>
+    Public Sub J171_FENVARIO9516DWithHeader()
+        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Site.Post("/Reports/FENVARIO9516DReport/SaveHeader/" & division, "AgencyName", "Agency " & T, "County", "County " & T, "VendorCode", "V1",
+                  "FENVARIOAnalyst", "Ann", "ContractNumber", "K1")
+        Assert.Contains("value=""County " & T & """", Site.GetPage("/Reports/FENVARIO9516DReport/ModifyHeader/" & division))
+        ' March: 22 weekdays of enrollment, 2 attended (on 2 days of operation) and 1 excused; before it in the fiscal
+        ' year, January and February's 42 weekdays with 1 attended.
+        Dim file = Report("/Reports/FENVARIO9516DReport/DisplayReport", "DataSource", "1", "DivisionID", division, "StartDate", "03/01/2026",
+                          "StopDate", "03/31/2026", "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1")
+        AssertPdf(file, "Program " & T, "Agency " & T, "County " & T, "42", "22", "3")
+        Assert.Equal("1,2,1,2,42,22,1,3", Sql("SELECT concat_ws(',', ""PriorDaysOfOperation"", ""CurrentDaysOfOperation"", ""PriorPeriodDaysOfAttendance"", " &
+            """CurrentDaysOfAttendance"", ""DaysOfEnrollmentPrior"", ""DaysOfEnrollmentCurrent"", ""DaysOfEnrollmentPriorAdjusted"", ""DaysOfEnrollmentCurrentAdjusted"") " &
+            "FROM ""srptFENVARIO9516D""(true, 0, '2026-03-01', '2026-03-31', 0, 0, " & Prov & ", 1)"))
+    End Sub
+    <Theory>
+    <InlineData("1", "Fam{0}, Pat")>
+    <InlineData("2", "Pat Fam{0}")>
+    <InlineData("3", "Provider {0}")>
+    Public Sub J164_FamilyReportAndMailingLabels(format As String, name As String)
+        Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", format, "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+                          "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true", "ShowSchedules", "true")
+        Assert.Contains("%PDF", file)
+        Assert.Contains(String.Format(name, T), file)
+        Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
+    End Sub
+End Class
