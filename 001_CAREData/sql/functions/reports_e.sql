@@ -1051,3 +1051,201 @@ LANGUAGE sql STABLE AS $$
            (x.p)."State", (x.p)."ZipCode", (x.a)."ZipCode", NULL::bytea
     FROM "rpteProviderRequest"("criProviderRequestDocumentationID") x
 $$;
+
+-- J231: the teachers of a provider's classrooms (one, or all) in the classroom in the dates, for the staff sign-in sheet.
+CREATE OR REPLACE FUNCTION "srptStaffSignInSheet"("criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("LastName" text, "FirstName" text, "AgencyName" text, "ProviderID" integer, "StartDate" timestamp, "ProviderName" text,
+               "StopDate" timestamp, "ClassName" text, "AgencyAddress" text, "CityState" text, "ZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT t."LastName", t."FirstName", a."AgencyName", p."ProviderID", "criStartDate", p."ProviderName", "criStopDate", cl."ClassName", a."Address1",
+           a."City" || ', ' || a."State", a."ZipCode"
+    FROM "tblClassroomTeacher" t
+    JOIN "tblClassroom" cl ON cl."ClassroomID" = t."ClassroomID"
+    JOIN "tblProvider" p ON p."ProviderID" = cl."ProviderID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR cl."ClassroomID" = "criClassroomID")
+      AND ("criStopDate" IS NULL OR coalesce(t."StartDate", "criStopDate") <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(t."StopDate", "criStartDate") >= "criStartDate")
+    ORDER BY p."ProviderName", cl."ClassName", t."LastName", t."FirstName"
+$$;
+
+-- J228: a line a child and calendar day of the dates (weekends left out when asked) for the children scheduled at the
+-- providers (agency-owned centers: 1, the others: 2, else all) on that day, sorted by child name (SortBy 1) or birth date;
+-- HasService where the day is in the schedule.
+CREATE OR REPLACE FUNCTION "rpteSignInSheet"("criDivisionID" double precision, "criProviderID" double precision, "criClassroomID" double precision,
+    "criChildCareCenter" double precision, "criStartDate" timestamp, "criStopDate" timestamp, "criSortBy" double precision, "criHideWeekendDays" boolean)
+RETURNS TABLE (d timestamp, s "tblSchedule", c "tblChild", f "tblFamily", p "tblProvider", "ClassName" text, "SortBy" text, "HasService" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT g.d, s, c, f, p, cl."ClassName", CASE WHEN "criSortBy" = 1 OR "criSortBy" IS NULL THEN c."LastName" || ', ' || c."FirstName" ELSE to_char(c."BirthDate", 'YYYYMMDD') END,
+           g.d BETWEEN s."StartDate" AND coalesce(s."StopDate", g.d)
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    CROSS JOIN LATERAL generate_series("criStartDate", "criStopDate", interval '1 day') g(d)
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criChildCareCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criChildCareCenter" = 1))
+      AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate"
+      AND NOT (coalesce("criHideWeekendDays", false) AND extract(isodow FROM g.d) IN (6, 7))
+$$;
+
+-- J228: the standard sign-in sheet.
+CREATE OR REPLACE FUNCTION "srptSignInSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" double precision DEFAULT 1, "criHideWeekendDays" boolean DEFAULT false)
+RETURNS TABLE ("CalendarDate" timestamp, "HasService" boolean, "Location" text, "ClassName" text, "SortBy" text, "ChildID" integer, "ProviderID" integer,
+               "ClassroomID" integer, "YearPart" integer, "MonthPart" integer, "ScheduleID" integer, "MonthName" text, "Private" boolean,
+               "FamilyFee" boolean, "ParentName" text, "FamilyID" integer, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x.d, x."HasService", (x.p)."ProviderName", x."ClassName", x."SortBy", (x.c)."ChildID", (x.p)."ProviderID", (x.s)."ClassroomID",
+           extract(year FROM x.d)::int, extract(month FROM x.d)::int, (x.s)."ScheduleID", trim(to_char(x.d, 'Month')), (x.s)."PayFamily",
+           (x.s)."IncludeInFamilyFee", (x.f)."PrimaryFirstName" || ' ' || (x.f)."PrimaryLastName", (x.f)."FamilyID", (x.c)."LastName" || ', ' || (x.c)."FirstName"
+    FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
+    ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
+$$;
+
+-- J228: the sign-in sheet of the PRINOVIK layout: the standard lines with the agency, provider and family's addresses
+-- and the weekdays the schedule's lines cover.
+CREATE OR REPLACE FUNCTION "srptSignInSheet_PRINOVIK"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" double precision DEFAULT 1, "criHideWeekendDays" boolean DEFAULT false)
+RETURNS TABLE ("HasService" boolean, "Is3rdWed" boolean, "IsClosed" boolean, "Location" text, "ClassName" text, "SortBy" text, "ChildID" integer,
+               "ProviderID" integer, "ClassroomID" integer, "YearPart" integer, "MonthPart" integer, "ScheduleID" integer, "AgencyName" text,
+               "AgencyAddress" text, "FamilyID" integer, "BestInterest" boolean, "AvailableBestInterest" boolean, "MonthName" text, "AgencyPhone" text,
+               "ProviderPhone" text, "ParentName" text, "SpecialistFirstName" text, "SpecialistLastName" text, "AgencyCity" text, "AgencyState" text,
+               "AgencyZipCode" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
+               "CalendarDate" timestamp, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean, "RegThu" boolean, "RegFri" boolean, "RegSat" boolean,
+               "RegSun" boolean, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."HasService", extract(isodow FROM x.d) = 3 AND extract(day FROM x.d) BETWEEN 15 AND 21, false, (x.p)."ProviderName", x."ClassName", x."SortBy",
+           (x.c)."ChildID", (x.p)."ProviderID", (x.s)."ClassroomID", extract(year FROM x.d)::int, extract(month FROM x.d)::int, (x.s)."ScheduleID",
+           a."AgencyName", a."Address1", (x.f)."FamilyID", NULL::boolean, NULL::boolean, trim(to_char(x.d, 'Month')), a."Phone", (x.p)."Phone",
+           (x.f)."PrimaryFirstName" || ' ' || (x.f)."PrimaryLastName", sp."FirstName", sp."LastName", a."City", a."State", a."ZipCode", (x.p)."Address1",
+           (x.p)."Address2", (x.p)."City", (x.p)."State", (x.p)."ZipCode", x.d, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean,
+           NULL::boolean, NULL::boolean, (x.c)."LastName" || ', ' || (x.c)."FirstName"
+    FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL "rptbSpecialist"((x.f)."FamilyID") sp ON true
+    ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
+$$;
+
+-- J228: the sign-in sheet of the LANDALIA layout (a line a child and day, weekends included).
+CREATE OR REPLACE FUNCTION "srptSignInSheet_LANDALIA"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criReportFormat" double precision DEFAULT 1)
+RETURNS TABLE ("ChildName" text, "ProviderName" text, "ProviderID" integer, "ClassName" text, "ClassroomID" integer, "CalendarDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (x.c)."LastName" || ', ' || (x.c)."FirstName", (x.p)."ProviderName", (x.p)."ProviderID", x."ClassName", (x.s)."ClassroomID", x.d
+    FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", 1, false) x
+    ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
+$$;
+
+-- J228: the legend of the absence types on the sign-in sheets.
+CREATE OR REPLACE FUNCTION "srptSignInSheet_subAbsenceType"()
+RETURNS TABLE ("AbsenceTypeCode" text, "AbsenceType" text, "Excused" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT "AbsenceTypeCode", "AbsenceType", "Excused" FROM "tlkpAbsenceType" WHERE NOT coalesce("AbsenceTypeInactive", false) ORDER BY "AbsenceTypeCode"
+$$;
+
+-- J222: the reminders of families (whose due date falls in the dates), of one reminder type (1 reminders, 2 compliance
+-- entries, else both), without the completed ones when asked.
+CREATE OR REPLACE FUNCTION "rpteFamilyReminder"("criStartDate" timestamp, "criStopDate" timestamp, "criReminderType" double precision,
+    "criExcludeCompletedReminderCompliance" boolean)
+RETURNS SETOF "tlnkFamilyReminder"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "tlnkFamilyReminder" r
+    WHERE ("criStartDate" IS NULL OR r."DueDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."DueDate" < "criStopDate" + interval '1 day')
+      AND CASE "criReminderType" WHEN 1 THEN NOT r."ComplianceEntry" WHEN 2 THEN r."ComplianceEntry" ELSE true END
+      AND NOT (coalesce("criExcludeCompletedReminderCompliance", false) AND r."CompletionDate" IS NOT NULL)
+$$;
+
+-- J222: the provider reminders, as the family ones.
+CREATE OR REPLACE FUNCTION "rpteProviderReminder"("criStartDate" timestamp, "criStopDate" timestamp, "criReminderType" double precision,
+    "criExcludeCompletedReminderCompliance" boolean)
+RETURNS SETOF "tlnkProviderReminder"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "tlnkProviderReminder" r
+    WHERE ("criStartDate" IS NULL OR r."DueDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."DueDate" < "criStopDate" + interval '1 day')
+      AND CASE "criReminderType" WHEN 1 THEN NOT r."ComplianceEntry" WHEN 2 THEN r."ComplianceEntry" ELSE true END
+      AND NOT (coalesce("criExcludeCompletedReminderCompliance", false) AND r."CompletionDate" IS NOT NULL)
+$$;
+
+-- J222: the family reminders of a division (a specialist's, a family's) due in the dates, by specialist.
+CREATE OR REPLACE FUNCTION "srptFamilyReview"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSpecialistID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false,
+    "criFamilyID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
+RETURNS TABLE ("FamilyID" integer, "DueDate" timestamp, "Description" text, "Type" text, "SpecialistID" integer, "SpecialistFirstName" text,
+               "SpecialistLastName" text, "PrimaryFirstName" text, "PrimaryLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."FamilyID", r."DueDate", r."Description", CASE WHEN r."ComplianceEntry" THEN 'Compliance' ELSE 'Reminder' END, s."SpecialistID",
+           s."FirstName", s."LastName", f."PrimaryFirstName", f."PrimaryLastName"
+    FROM "rpteFamilyReminder"("criStartDate", "criStopDate", "criReminderType", "criExcludeCompletedReminderCompliance") r
+    JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    LEFT JOIN "tlkpSpecialist" s ON s."SpecialistID" = r."SpecialistID"
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR r."SpecialistID" = "criSpecialistID")
+    ORDER BY s."LastName", s."FirstName", r."DueDate", f."PrimaryLastName"
+$$;
+
+-- J222: a family's reminders in the dates (from the family's reminder screen).
+CREATE OR REPLACE FUNCTION "srptFamilyReminderDate_CARENET"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criReminderType" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false)
+RETURNS TABLE ("FamilyName" text, "FamilyID" integer, "Description" text, "ReviewDateFormatted" text, "Type" text)
+LANGUAGE sql STABLE AS $$
+    SELECT f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."FamilyID", r."Description", to_char(r."DueDate", 'MM/DD/YYYY'),
+           CASE WHEN r."ComplianceEntry" THEN 'Compliance' ELSE 'Reminder' END
+    FROM "rpteFamilyReminder"("criStartDate", "criStopDate", "criReminderType", "criExcludeCompletedReminderCompliance") r
+    JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    WHERE coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID"
+    ORDER BY r."DueDate"
+$$;
+
+-- J222: the provider reminders (a provider's, a specialist's; a division's by its families' schedules) due in the dates.
+CREATE OR REPLACE FUNCTION "srptProviderReminderDate_CARENET"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSpecialistID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false,
+    "criProviderID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
+RETURNS TABLE ("Description" text, "ReviewDateFormatted" text, "ProviderName" text, "ProviderID" integer, "SpecialistID" integer,
+               "SpecialistFirstName" text, "SpecialistLastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."Description", to_char(r."DueDate", 'MM/DD/YYYY'), p."ProviderName", p."ProviderID", s."SpecialistID", s."FirstName", s."LastName"
+    FROM "rpteProviderReminder"("criStartDate", "criStopDate", "criReminderType", "criExcludeCompletedReminderCompliance") r
+    JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    LEFT JOIN "tlkpSpecialist" s ON s."SpecialistID" = r."SpecialistID"
+    WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criSpecialistID", 0) = 0 OR r."SpecialistID" = "criSpecialistID")
+      AND (coalesce("criDivisionID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblSchedule" x JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+                                                      JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID" WHERE x."ProviderID" = p."ProviderID" AND f."DivisionID" = "criDivisionID"))
+    ORDER BY p."ProviderName", r."DueDate"
+$$;
+
+-- J222: the dashboard's family reminders: those not completed of the specialists the user is linked to, due within each
+-- link's days of notice (or already due).
+CREATE OR REPLACE FUNCTION "srptFamilyReminder_Dashboard"("criUserID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
+RETURNS TABLE ("SpecialistName" text, "ExpirationNotice" integer, "DueDate" timestamp, "FamilyName" text, "FamilyID" integer, "Description" text,
+               "Type" text, "FamilyCount" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT s."FirstName" || ' ' || s."LastName", su."ExpirationNotice", r."DueDate", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."FamilyID",
+           r."Description", CASE WHEN r."ComplianceEntry" THEN 'Compliance' ELSE 'Reminder' END, dense_rank() OVER (ORDER BY f."FamilyID") + dense_rank() OVER (ORDER BY f."FamilyID" DESC) - 1
+    FROM "tlnkSpecialistUser" su
+    JOIN "tlkpSpecialist" s ON s."SpecialistID" = su."SpecialistID"
+    JOIN "rpteFamilyReminder"(NULL, NULL, "criReminderType", true) r ON r."SpecialistID" = su."SpecialistID"
+    JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
+    WHERE su."UserID" = "criUserID" AND r."DueDate" <= current_date + coalesce(su."ExpirationNotice", 0)
+    ORDER BY r."DueDate", f."PrimaryLastName"
+$$;
+
+-- J222: the dashboard's provider reminders, as the family ones.
+CREATE OR REPLACE FUNCTION "srptProviderReminder_Dashboard"("criUserID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
+RETURNS TABLE ("SpecialistName" text, "ExpirationNotice" integer, "DueDate" timestamp, "ProviderName" text, "ProviderID" integer, "Description" text,
+               "Type" text, "ProviderCount" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT s."FirstName" || ' ' || s."LastName", su."ExpirationNotice", r."DueDate", p."ProviderName", p."ProviderID", r."Description",
+           CASE WHEN r."ComplianceEntry" THEN 'Compliance' ELSE 'Reminder' END, dense_rank() OVER (ORDER BY p."ProviderID") + dense_rank() OVER (ORDER BY p."ProviderID" DESC) - 1
+    FROM "tlnkSpecialistUser" su
+    JOIN "tlkpSpecialist" s ON s."SpecialistID" = su."SpecialistID"
+    JOIN "rpteProviderReminder"(NULL, NULL, "criReminderType", true) r ON r."SpecialistID" = su."SpecialistID"
+    JOIN "tblProvider" p ON p."ProviderID" = r."ProviderID"
+    WHERE su."UserID" = "criUserID" AND r."DueDate" <= current_date + coalesce(su."ExpirationNotice", 0)
+    ORDER BY r."DueDate", p."ProviderName"
+$$;
