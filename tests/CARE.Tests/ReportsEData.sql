@@ -2,8 +2,9 @@
 -- voided payment, a waived-fee income history, a rate book with a rate to age 4, regional market rates below the schedule's rate, a school
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
 -- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
--- date of its payment, a family (red-flag), child and provider status, and two
--- requests for documentation, one of a letter template.
+-- date of its payment, a family (red-flag), child and provider status, two
+-- requests for documentation (one of a letter template), a classroom teacher, and family and provider reminders of
+-- the specialist.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -24,7 +25,8 @@ BEGIN
         ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tlkpStatus', 'StatusID'], ['tlkpChildStatus', 'ChildStatusID'],
         ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
         ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
-        ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
+        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -87,4 +89,12 @@ BEGIN
         VALUES (false, false, false, true, false, 'Please call us __T__', true) RETURNING "ProviderNOATemplateID" INTO ct;
     INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID", "TemplateID")
         VALUES (prov, '2026-02-01', '2026-02-15', 'Letter __T__', 1, 1, ct);
+    INSERT INTO "tblClassroomTeacher" ("ClassroomID", "LastName", "FirstName", "StartDate", "PrimaryTeacher")
+        SELECT "ClassroomID", 'Teach__T__', 'Tia', '2026-01-01', true FROM "tblClassroom" WHERE "ProviderID" = prov;
+    rt := (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__');
+    INSERT INTO "tlnkFamilyReminder" ("FamilyReminderID", "FamilyID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
+        SELECT (SELECT coalesce(max("FamilyReminderID"), 0) FROM "tlnkFamilyReminder") + n, fam, rt, CASE n WHEN 1 THEN current_date + 5 ELSE '2026-02-10' END,
+            CASE n WHEN 1 THEN 'Recertify __T__' ELSE 'Income proof __T__' END, n = 2 FROM generate_series(1, 2) n;
+    INSERT INTO "tlnkProviderReminder" ("ProviderID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
+        VALUES (prov, rt, current_date + 5, 'Visit __T__', false);
 END $$;

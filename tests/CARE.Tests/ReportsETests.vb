@@ -96,6 +96,12 @@ Public Class ReportsETests
     <InlineData("ProviderReport/DisplayReport", "DivisionID=1&ProgramID=0&ProviderID={Prov}&OnHold=2&Purge=2&SpanishSpeaking=2&DirectDeposit=2&AgencyOwnedCenter=2&Denied=2&Address=1&SortBy=1&ReportFormat=2", "Provider {T}|1 Main St|Town{T} CA 95000")>
     <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Request}", "Provider {T}|Request {T}|License {T}")>
     <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Letter}", "Dear Provider {T}:|Please call us {T}")>
+    <InlineData("ReminderReport/DisplayReport", "ReportFormat=1&DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Pat Fam{T}|Income proof {T}|Recertify {T}")>
+    <InlineData("ReminderReport/DisplayReport", "ReportFormat=2&DivisionID=1&ProviderID={Prov}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Provider {T}|Visit {T}|Sam Spec{T}")>
+    <InlineData("ReminderReport/DisplayReport_ReminderForm", "ID={Fam}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=2", "Fam{T}, Pat|Income proof {T}|Compliance")>
+    <InlineData("ReminderReport/DisplayReport_ReminderProvider", "ID={Prov}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Provider {T}|Visit {T}")>
+    <InlineData("StaffSignInSheetReport/DisplayReport", "ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026", "Provider {T}|Room {T}|Teach{T}, Tia")>
+    <InlineData("SignInSheetReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1", "Kid{T}, Kim|Pat Fam{T}|2/6/2026")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -106,7 +112,8 @@ Public Class ReportsETests
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
                           "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
-                          "ProviderRequestForDocumentationReport"}
+                          "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
+                          "StaffSignInSheetReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -140,6 +147,34 @@ Public Class ReportsETests
         Dim criteria = "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&isExcelExport=1&RankStart="
         Assert.Contains(Fill("2,{Fam},Fam{T},Pat,2345.6700,3,1/1/2026,{Kid},Kid{T},Kim,3/1/2022,"), Report("/Reports/RankReport/DisplayReport", criteria & "2"))
         Assert.DoesNotContain("Kid" & T, Report("/Reports/RankReport/DisplayReport", criteria & "3"))
+    End Sub
+
+    <Fact>
+    Public Sub J222_DashboardListsTheRemindersOfTheUsersSpecialistsWithinTheNotice()
+        ' Linked to the test's specialist with 30 days' notice, the administrator sees its reminders due in 5 days (and the overdue one).
+        Dim specialist = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")
+        Sql("INSERT INTO ""tlnkSpecialistUser"" (""SpecialistID"", ""UserID"", ""ExpirationNotice"") VALUES (" & specialist & ", 1, 30)")
+        Try
+            AssertPdf(Report("/Reports/ReminderReport/DisplayReport_Dashboard", "ReminderType=0"), "Fam{T}, Pat|Recertify {T}|Income proof {T}")
+            AssertPdf(Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"), "Provider {T}|Visit {T}")
+            Sql("UPDATE ""tlnkSpecialistUser"" SET ""ExpirationNotice"" = 2 WHERE ""SpecialistID"" = " & specialist)
+            Assert.DoesNotContain("Visit " & T, Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"))
+        Finally
+            Sql("DELETE FROM ""tlnkSpecialistUser"" WHERE ""SpecialistID"" = " & specialist)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J228_SignInSheetLayoutsOfTheSystemOption()
+        Dim criteria = "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"
+        For Each layout In {"1|Kid{T}, Kim|Pickup Time", "2|Kid{T}, Kim|Pat Fam{T}|Mon 2/2"}
+            Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'SignInSheetFormat', '" & layout.Split("|"c)(0) & "' FROM ""tlkpOption""")
+            Try
+                AssertPdf(Report("/Reports/SignInSheetReport/DisplayReport", criteria), layout.Substring(2))
+            Finally
+                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'SignInSheetFormat'")
+            End Try
+        Next
     End Sub
 
     <Fact>
