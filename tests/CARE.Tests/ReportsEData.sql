@@ -3,8 +3,8 @@
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
 -- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
 -- date of its payment, a family (red-flag), child and provider status, two
--- requests for documentation (one of a letter template), a classroom teacher, and family and provider reminders of
--- the specialist.
+-- requests for documentation (one of a letter template), a classroom teacher, family and provider reminders of the
+-- specialist, and a payment moved to a new program by a program transfer.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -26,7 +26,7 @@ BEGIN
         ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
         ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
         ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
-        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -97,4 +97,13 @@ BEGIN
             CASE n WHEN 1 THEN 'Recertify __T__' ELSE 'Income proof __T__' END, n = 2 FROM generate_series(1, 2) n;
     INSERT INTO "tlnkProviderReminder" ("ProviderID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
         VALUES (prov, rt, current_date + 5, 'Visit __T__', false);
+    INSERT INTO "tblProgram" ("ProgramName", "ProgramCode", "Inactive", "RMRDescriptionID", "UseProviderRMR")
+        VALUES ('New program __T__', 'N__T__', false, 0, false) RETURNING "ProgramID" INTO ct;
+    INSERT INTO "tblProgramTransfer" ("UserID", "ProgramIDOriginal", "ProgramIDNew")
+        SELECT 1, "ProgramID", ct FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
+    INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate",
+        "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
+        "ExportDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "TransferDate")
+    VALUES ('2026-04-05', 3, 7003, fam, kid, ct, sch, prov, '2026-01-01', '2026-01-31', pt, 0, 0, 456.78, 1, 456.78, false, 1, false, true,
+        '2026-04-06', false, 0, false, false, false, false, '2026-04-10');
 END $$;

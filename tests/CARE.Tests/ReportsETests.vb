@@ -102,6 +102,9 @@ Public Class ReportsETests
     <InlineData("ReminderReport/DisplayReport_ReminderProvider", "ID={Prov}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Provider {T}|Visit {T}")>
     <InlineData("StaffSignInSheetReport/DisplayReport", "ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026", "Provider {T}|Room {T}|Teach{T}, Tia")>
     <InlineData("SignInSheetReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1", "Kid{T}, Kim|Pat Fam{T}|2/6/2026")>
+    <InlineData("TemplateReport/DisplayReport", "", "Template Only|Child Care Agency")>
+    <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=1&DivisionID=1&DataSource=1&ProviderID={Prov}&TransferStart=4/1/2026&TransferStop=4/30/2026", "Fam{T}, Pat|456.7800|Program {T}|New program {T}|7003")>
+    <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=2&DivisionID=1&DataSource=1&ProviderID={Prov}&ExportStart=4/1/2026&ExportStop=4/30/2026", "Fam{T}, Pat|456.7800|New program {T}|7003")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -113,7 +116,7 @@ Public Class ReportsETests
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
                           "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
-                          "StaffSignInSheetReport"}
+                          "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub

@@ -1249,3 +1249,74 @@ LANGUAGE sql STABLE AS $$
     WHERE su."UserID" = "criUserID" AND r."DueDate" <= current_date + coalesce(su."ExpirationNotice", 0)
     ORDER BY r."DueDate", p."ProviderName"
 $$;
+
+-- J239: the provider payments (current, or archived for data source 2) moved to another funding source: lines with a
+-- transfer date whose program is the new program of a program transfer, with the original program, the family fees
+-- charged for the child in the service month, within the criteria (TransferFrom/To: the original and new program).
+CREATE OR REPLACE FUNCTION "rpteFundingSourceTransfer"("criDivisionID" double precision, "criDataSource" double precision, "criProviderID" double precision,
+    "criTransferFrom" double precision, "criTransferTo" double precision, "criFamilyID" double precision, "criChildID" double precision,
+    "criExportStart" timestamp, "criExportStop" timestamp, "criServiceStart" timestamp, "criServiceStop" timestamp)
+RETURNS TABLE ("FamilyID" integer, "ChildID" integer, "ProgramID" integer, "StartDate" timestamp, "ExportDate" timestamp, "VoucherID" integer,
+               "Total" numeric, "TransferDate" timestamp, "ParentName" text, "ProviderName" text, "FromProgram" text, "ToProgram" text, "FamilyFee" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT a."FamilyID", a."ChildID", a."ProgramID", a."StartDate", a."ExportDate", a."VoucherID", a."Total", a."TransferDate",
+           f."PrimaryLastName" || ', ' || f."PrimaryFirstName", p."ProviderName", po."ProgramName", pn."ProgramName",
+           coalesce((SELECT sum(ar."Total") FROM "tblARLedger" ar WHERE ar."ChildID" = a."ChildID" AND NOT ar."Void" AND ar."Total" > 0
+                       AND date_trunc('month', ar."StartDate") = date_trunc('month', a."StartDate")), 0)
+    FROM (SELECT "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "ExportDate", "VoucherID", "Total", "TransferDate", "Void"
+          FROM "tblAPLedger" WHERE coalesce("criDataSource", 1) <> 2
+          UNION ALL
+          SELECT "FamilyID", "ChildID", "ProgramID", "ProviderID", "StartDate", "ExportDate", "VoucherID", "Total", "TransferDate", "Void"
+          FROM "tarcAPLedger" WHERE "criDataSource" = 2) a
+    JOIN LATERAL (SELECT * FROM "tblProgramTransfer" t WHERE t."ProgramIDNew" = a."ProgramID" ORDER BY t."ProgramTransferID" DESC LIMIT 1) t ON true
+    JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+    LEFT JOIN "tblProgram" po ON po."ProgramID" = t."ProgramIDOriginal"
+    LEFT JOIN "tblProgram" pn ON pn."ProgramID" = t."ProgramIDNew"
+    WHERE a."TransferDate" IS NOT NULL AND NOT a."Void" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID") AND (coalesce("criFamilyID", 0) = 0 OR a."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID")
+      AND (coalesce("criTransferFrom", 0) = 0 OR t."ProgramIDOriginal" = "criTransferFrom") AND (coalesce("criTransferTo", 0) = 0 OR t."ProgramIDNew" = "criTransferTo")
+      AND ("criExportStart" IS NULL OR a."ExportDate" >= "criExportStart") AND ("criExportStop" IS NULL OR a."ExportDate" < "criExportStop" + interval '1 day')
+      AND ("criServiceStart" IS NULL OR a."StartDate" >= "criServiceStart") AND ("criServiceStop" IS NULL OR a."StartDate" <= "criServiceStop")
+$$;
+
+-- J239: the transfer batch: the lines transferred in the transfer dates, with the counts of families and children.
+CREATE OR REPLACE FUNCTION "srptTransferFundingSourceBatch"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "criProviderID" double precision DEFAULT NULL, "criTransferFrom" double precision DEFAULT NULL, "criTransferTo" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criExportStart" timestamp DEFAULT NULL,
+    "criExportStop" timestamp DEFAULT NULL, "criServiceStart" timestamp DEFAULT NULL, "criServiceStop" timestamp DEFAULT NULL,
+    "criTransferStart" timestamp DEFAULT NULL, "criTransferStop" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "ParentName" text, "ChildID" integer, "ProviderName" text, "FamilyFeeAmount" numeric, "VoucherAmount" numeric,
+               "ServiceDate" timestamp, "ProgramName" text, "NewProgramName" text, "ExportDate" timestamp, "VoucherID" integer, "ProgramID" integer,
+               "FamilyIDCount" bigint, "ChildIDCount" bigint, "ReportMonth" integer, "ReportYear" integer, "FiscalYear" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."FamilyID", x."ParentName", x."ChildID", x."ProviderName", x."FamilyFee", x."Total",
+           x."StartDate", x."FromProgram", x."ToProgram", x."ExportDate", x."VoucherID", x."ProgramID",
+           dense_rank() OVER (ORDER BY x."FamilyID") + dense_rank() OVER (ORDER BY x."FamilyID" DESC) - 1,
+           dense_rank() OVER (ORDER BY x."ChildID") + dense_rank() OVER (ORDER BY x."ChildID" DESC) - 1,
+           extract(month FROM x."StartDate")::int, extract(year FROM x."StartDate")::int,
+           CASE WHEN extract(month FROM x."StartDate") >= 7 THEN extract(year FROM x."StartDate") || '-' || extract(year FROM x."StartDate") + 1
+                ELSE extract(year FROM x."StartDate") - 1 || '-' || extract(year FROM x."StartDate") END
+    FROM "rpteFundingSourceTransfer"("criDivisionID", "criDataSource", "criProviderID", "criTransferFrom", "criTransferTo", "criFamilyID", "criChildID",
+                                     "criExportStart", "criExportStop", "criServiceStart", "criServiceStop") x
+    WHERE ("criTransferStart" IS NULL OR x."TransferDate" >= "criTransferStart") AND ("criTransferStop" IS NULL OR x."TransferDate" < "criTransferStop" + interval '1 day')
+    ORDER BY x."FromProgram", x."ParentName", x."ChildID", x."StartDate"
+$$;
+
+-- J239: the transmittal of the transferred lines of a voucher range.
+CREATE OR REPLACE FUNCTION "srptTransferFundingSourceTransmittal"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
+    "criProviderID" double precision DEFAULT NULL, "criTransferFrom" double precision DEFAULT NULL, "criTransferTo" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criExportStart" timestamp DEFAULT NULL,
+    "criExportStop" timestamp DEFAULT NULL, "criServiceStart" timestamp DEFAULT NULL, "criServiceStop" timestamp DEFAULT NULL,
+    "criVoucherFrom" double precision DEFAULT NULL, "criVoucherTo" double precision DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ProviderName" text, "ParentFee" numeric, "VoucherAmount" numeric, "StartDate" timestamp, "ExportDate" timestamp,
+               "VoucherID" integer, "ProgramID" integer, "FamilyID" integer, "ParentName" text, "TransferFrom" text, "TransferTo" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildID", x."ProviderName", x."FamilyFee", x."Total", x."StartDate", x."ExportDate", x."VoucherID", x."ProgramID",
+           x."FamilyID", x."ParentName", x."FromProgram", x."ToProgram"
+    FROM "rpteFundingSourceTransfer"("criDivisionID", "criDataSource", "criProviderID", "criTransferFrom", "criTransferTo", "criFamilyID", "criChildID",
+                                     "criExportStart", "criExportStop", "criServiceStart", "criServiceStop") x
+    WHERE ("criVoucherFrom" IS NULL OR x."VoucherID" >= "criVoucherFrom") AND ("criVoucherTo" IS NULL OR x."VoucherID" <= "criVoucherTo")
+    ORDER BY x."VoucherID", x."ParentName", x."ChildID"
+$$;
