@@ -4,7 +4,8 @@
 -- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
 -- date of its payment, a family (red-flag), child and provider status, two
 -- requests for documentation (one of a letter template), a classroom teacher, family and provider reminders of the
--- specialist, and a payment moved to a new program by a program transfer.
+-- specialist, a payment moved to a new program by a program transfer,
+-- and a garnishment withheld from a payment not yet exported.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -26,7 +27,7 @@ BEGIN
         ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
         ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
         ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
-        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderGarnishment', 'ProviderGarnishmentID'], ['tblCheck', 'CheckID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -106,4 +107,11 @@ BEGIN
         "ExportDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "TransferDate")
     VALUES ('2026-04-05', 3, 7003, fam, kid, ct, sch, prov, '2026-01-01', '2026-01-31', pt, 0, 0, 456.78, 1, 456.78, false, 1, false, true,
         '2026-04-06', false, 0, false, false, false, false, '2026-04-10');
+    INSERT INTO "tblProviderGarnishment" ("ProviderID", "GarnishmentType", "GarnishmentRate", "GarnishmentTotal", "StartDate", "StopDate", "PayTo")
+        VALUES (prov, 1, 20, 200, '2026-05-01', '2026-12-31', prov) RETURNING "ProviderGarnishmentID" INTO ct;
+    INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "ProviderGarnishmentID",
+        "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
+        "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
+    SELECT '2026-06-05', 4, 7004, fam, kid, "ProgramID", sch, prov, ct, '2026-05-01', '2026-05-31', pt, 0, 0, -20.25, 1, -20.25, false, 1, false, false,
+        false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
 END $$;

@@ -105,6 +105,10 @@ Public Class ReportsETests
     <InlineData("TemplateReport/DisplayReport", "", "Template Only|Child Care Agency")>
     <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=1&DivisionID=1&DataSource=1&ProviderID={Prov}&TransferStart=4/1/2026&TransferStop=4/30/2026", "Fam{T}, Pat|456.7800|Program {T}|New program {T}|7003")>
     <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=2&DivisionID=1&DataSource=1&ProviderID={Prov}&ExportStart=4/1/2026&ExportStop=4/30/2026", "Fam{T}, Pat|456.7800|New program {T}|7003")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=1", "Payee {T}|Kim Kid{T}|7001|$1,234.56")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=2", "Provider {T}|Kim Kid{T}|Program {T}|$1,234.56")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=3", "Provider {T}|Kim Kid{T}|Program {T}|7001")>
+    <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -178,6 +182,21 @@ Public Class ReportsETests
                 Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'SignInSheetFormat'")
             End Try
         Next
+    End Sub
+
+    <Fact>
+    Public Sub J241_PreExportErrorsAndChecks()
+        ' Without an AP ID the provider's unexported garnishment line is an export error: the JSON check says so when the option asks.
+        Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
+        AssertPdf(Report("/Reports/VoucherReport/PrintVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"), "Provider {T}|7004|No AP ID")
+        Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'PreExportErrorReport', '1' FROM ""tlkpOption""")
+        Try
+            Assert.Contains("""error"":true", Report("/Reports/VoucherReport/CheckVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"))
+        Finally
+            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'PreExportErrorReport'")
+        End Try
+        AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
+                         "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
     End Sub
 
     <Fact>

@@ -1320,3 +1320,191 @@ LANGUAGE sql STABLE AS $$
     WHERE ("criVoucherFrom" IS NULL OR x."VoucherID" >= "criVoucherFrom") AND ("criVoucherTo" IS NULL OR x."VoucherID" <= "criVoucherTo")
     ORDER BY x."VoucherID", x."ParentName", x."ChildID"
 $$;
+
+-- J241: the voucher lines (the provider payment history's ledger rows, "ppLedger") with their provider, family, child and
+-- program, and the number of providers; SortValue is the provider name (sort 1), the payee (2), the control number (3)
+-- or the batch and voucher (else).
+CREATE OR REPLACE FUNCTION "srptVoucher"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS TABLE ("BatchID" integer, "ProgramName" text, "StartDate" timestamp, "StopDate" timestamp, "Units" numeric, "PaymentType" text,
+               "CareTime" text, "RateType" text, "Rate" numeric, "Total" numeric, "ProgramID" integer, "ScheduleID" integer, "ProviderCount" bigint,
+               "FamilyID" integer, "Payee" text, "ProviderID" integer, "ProviderAPID" text, "PayWho" text, "ProviderName" text, "ChildID" integer,
+               "CaseNumber" text, "VoucherID" integer, "VoucherDate" timestamp, "LastName" text, "FirstName" text, "Notes" text, "SortValue" text,
+               "Year" integer, "Month" integer, "ControlNumber" text, "ProgramCode" text, "RateTypeCode" text, "ProviderGarnishmentID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT l."BatchID", g."ProgramName", l."StartDate", l."StopDate", l."Units", pt."PaymentType", ct."CareTime", rt."RateType", l."Rate", l."Total",
+           l."ProgramID", l."ScheduleID", dense_rank() OVER (ORDER BY l."ProviderID") + dense_rank() OVER (ORDER BY l."ProviderID" DESC) - 1,
+           l."FamilyID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"), p."ProviderID", p."ProviderAPID",
+           CASE WHEN l."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, p."ProviderName", l."ChildID", f."CaseNumber", l."VoucherID", l."LedgerDate",
+           c."LastName", c."FirstName", l."Notes",
+           CASE "criSortBy" WHEN 1 THEN p."ProviderName" WHEN 2 THEN "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID") WHEN 3 THEN l."ControlNumber"
+                ELSE lpad(l."BatchID"::text, 10, '0') || lpad(l."VoucherID"::text, 10, '0') END,
+           extract(year FROM l."StartDate")::int, extract(month FROM l."StartDate")::int, l."ControlNumber", g."ProgramCode", rt."RateTypeCode",
+           l."ProviderGarnishmentID"
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    LEFT JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = l."ChildID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = l."ProgramID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
+    LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
+    ORDER BY 27, l."BatchID", l."VoucherID", c."LastName", c."FirstName", l."StartDate"
+$$;
+
+-- J241: the voucher grand totals, a line a batch.
+CREATE OR REPLACE FUNCTION "srptVoucher_GrandTotal"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS TABLE ("ProviderCount" bigint, "BatchID" integer, "GrandTotals" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT max(v."ProviderCount"), v."BatchID", sum(v."Total")
+    FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
+    GROUP BY v."BatchID" ORDER BY v."BatchID"
+$$;
+
+-- J241: the voucher summary by control number: a line a control number, its batch date and total (printed by the
+-- voucher history's control number layout).
+CREATE OR REPLACE FUNCTION "srptVoucherSummary"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("BatchDate" timestamp, "ControlNumber" text, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT min(v."VoucherDate"), v."ControlNumber", sum(v."Total")
+    FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
+    GROUP BY v."ControlNumber" ORDER BY v."ControlNumber"
+$$;
+
+-- J241: the vouchers of the GARNEVIA layout: a line a child, program and service month.
+CREATE OR REPLACE FUNCTION "srptVoucher_GARNEVIA"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("BatchDate" timestamp, "PaymentMonth" text, "ProviderName" text, "ProviderAPID" text, "ChildName" text, "ProgramName" text,
+               "ServiceMonth" text, "PaymentAmount" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT min(v."VoucherDate"), to_char(min(v."VoucherDate"), 'MM/YYYY'), v."ProviderName", v."ProviderAPID", v."LastName" || ', ' || v."FirstName",
+           v."ProgramName", to_char(v."StartDate", 'MM/YYYY'), sum(v."Total")
+    FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
+    GROUP BY v."ProviderName", v."ProviderAPID", v."LastName", v."FirstName", v."ProgramName", to_char(v."StartDate", 'MM/YYYY')
+    ORDER BY v."ProviderName", 5, 7
+$$;
+
+-- J241: the vouchers of the 4Cs layout: the lines numbered within their batch.
+CREATE OR REPLACE FUNCTION "srptVoucher4CsVelvora"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("ProviderCount" bigint, "ProgramCode" text, "Units" numeric, "RateTypeAbbr" text, "Rate" numeric, "Total" numeric, "ScheduleID" integer,
+               "VoucherMonth" text, "ChildID" integer, "IdentityID" bigint, "MaxIdentityID" bigint, "BatchID" integer, "Payee" text, "CaseNumber" text,
+               "FamilyID" integer, "ProviderID" integer, "ProviderAPID" text, "PayProvider" boolean, "PayFamily" boolean, "LastName" text, "FirstName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT v."ProviderCount", v."ProgramCode", v."Units", coalesce(v."RateTypeCode", left(v."RateType", 1)), v."Rate", v."Total", v."ScheduleID",
+           to_char(v."StartDate", 'MM/YYYY'), v."ChildID", row_number() OVER (PARTITION BY v."BatchID" ORDER BY v."Payee", v."LastName", v."FirstName", v."StartDate"),
+           count(*) OVER (PARTITION BY v."BatchID"), v."BatchID", v."Payee", v."CaseNumber", v."FamilyID", v."ProviderID", v."ProviderAPID",
+           v."PayWho" = 'Provider', v."PayWho" = 'Family', v."LastName", v."FirstName"
+    FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
+    ORDER BY v."BatchID", 10
+$$;
+
+-- J241: the garnishments withheld from the providers' payments, a line a garnishment and program, with who is paid.
+CREATE OR REPLACE FUNCTION "srptProviderGarnishment"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criGarnishingUserID" integer DEFAULT NULL)
+RETURNS TABLE ("ProviderCount" bigint, "ProviderGarnishmentAmount" numeric, "ProgramID" integer, "ProgramName" text, "StartDate" timestamp,
+               "StopDate" timestamp, "ProviderName" text, "ProviderAPID" text, "PayToName" text, "PayToAPID" text)
+LANGUAGE sql STABLE AS $$
+    SELECT max(v."ProviderCount"), -sum(v."Total"), v."ProgramID", v."ProgramName", min(v."StartDate"), max(v."StopDate"), v."ProviderName",
+           v."ProviderAPID", coalesce(pay."PayeeName", pay."ProviderName"), pay."ProviderAPID"
+    FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
+    JOIN "tblProviderGarnishment" g ON g."ProviderGarnishmentID" = v."ProviderGarnishmentID"
+    LEFT JOIN "tblProvider" pay ON pay."ProviderID" = g."PayTo"
+    GROUP BY g."ProviderGarnishmentID", v."ProgramID", v."ProgramName", v."ProviderName", v."ProviderAPID", pay."PayeeName", pay."ProviderName", pay."ProviderAPID"
+    ORDER BY v."ProviderName", v."ProgramName"
+$$;
+
+-- J241: the voucher lines not yet exported that the export would reject: a provider without an AP ID, tax ID or address.
+CREATE OR REPLACE FUNCTION "spVoucherExport_PreExportError"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
+    "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL,
+    "criInvoiceDate" timestamp DEFAULT NULL, "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "crivoucherDateFrom" timestamp DEFAULT NULL, "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL,
+    "criExport" integer DEFAULT NULL, "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL, "criBankAccountID" integer DEFAULT NULL,
+    "criCheckNumberFrom" integer DEFAULT NULL, "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
+RETURNS TABLE ("BatchID" integer, "VoucherID" integer, "ProviderID" integer, "ProviderName" text, "Error" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT l."BatchID", l."VoucherID", p."ProviderID", p."ProviderName",
+           concat_ws('; ', CASE WHEN coalesce(p."ProviderAPID", '') = '' THEN 'No AP ID' END, CASE WHEN coalesce(p."TaxID", '') = '' THEN 'No tax ID' END,
+                     CASE WHEN coalesce(coalesce(p."MailAddress1", p."Address1"), '') = '' THEN 'No address' END)
+    FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
+        "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+        "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom",
+        "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments",
+        "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    WHERE NOT l."Exported" AND NOT l."Void"
+      AND (coalesce(p."ProviderAPID", '') = '' OR coalesce(p."TaxID", '') = '' OR coalesce(coalesce(p."MailAddress1", p."Address1"), '') = '')
+    ORDER BY l."BatchID", l."VoucherID"
+$$;
