@@ -296,10 +296,64 @@ Public Class FamilyScreenTests
         Assert.Equal("Boss Bob", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
         Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
         Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+        Dim contactID = Sql("SELECT ""FamilyServiceNeedContactsID"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeedContacts/UpdateDetail", "id", contactID, "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
+        Assert.Equal("Boss Bill 12", Sql("SELECT ""ContactName"" || ' ' || ""Extension"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedContactsID"" = " & contactID))
+        Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyServiceNeedContacts/DeleteDetail?id=" & contactID))
 
         Site.Post("/CaseManagement/FamilyServiceNeed/Update/" & needID & "?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name)
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeed"" WHERE ""FamilyServiceNeedID"" = " & needID & " AND ""School"" AND NOT ""Employment""")))
         Site.Post("/CaseManagement/FamilyServiceNeed/Delete/" & needID & "?parentId=" & id)
         Assert.DoesNotContain(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+    End Sub
+
+    ''' <summary>Adds an employment or a school to a new family through its Create form; its ID.</summary>
+    Private Function AddEmploymentOrSchool(kind As String, nameField As String) As Integer
+        Dim id = AddFamily(kind & TestData.UniqueText())
+        Site.Post("/CaseManagement/Family" & kind & "/Create?parentId=" & id, "FamilyID", id.ToString(), nameField, kind & " place", "ParentType", "1", "StartDate", "01/01/2026", "ZipCode", "")
+        Return CInt(Sql("SELECT ""Family" & kind & "ID"" FROM ""tblFamily" & kind & """ WHERE ""FamilyID"" = " & id))
+    End Function
+
+    ''' <summary>An employment or school week schedule: added, a day/time line added to its working copy (an employment
+    ''' line with its days), saved back by the schedule's Update, listed, and the line and schedule deleted.</summary>
+    <Theory>
+    <InlineData("Employment", "CompanyName")>
+    <InlineData("School", "Name")>
+    Public Sub ScheduleIsSavedWithItsDayLines(kind As String, nameField As String)
+        Dim parent = AddEmploymentOrSchool(kind, nameField)
+        Dim parentKey = "family" & kind & "ID=" & parent, screen = "/CaseManagement/Family" & kind & "Schedule/"
+        Assert.Contains("name=""EffectiveDate""", Site.GetPage(screen & "Add?Header=h&" & parentKey))
+        Site.Post(screen & "Create?Header=h&" & parentKey, "ShowAdd", "True", "EffectiveDate", "02/01/2026", "WeeklyHours", "30", "Memo", "first")
+        Dim schedule = "Family" & kind & "ScheduleID=" & CInt(Sql("SELECT ""Family" & kind & "ScheduleID"" FROM ""tblFamily" & kind & "Schedule"" WHERE ""Family" & kind & "ID"" = " & parent))
+        Dim line = Site.Post("/CaseManagement/Family" & kind & "ScheduleDetail/Create?" & schedule, "Variable", "false", "StartTime", "08:00", "StopTime", "14:00", "Hours", "6", "WeeklyHours", "30")
+        Dim lineKey = Regex.Match(line, "Family" & kind & "ScheduleDetailID=\d+").Value
+        If kind = "Employment" Then Site.Post("/CaseManagement/FamilyEmploymentScheduleDetail/detailDays?" & schedule & "&" & lineKey, "Mon", "true", "Wed", "true")
+        Dim shown = Site.Post(screen & "Update?Header=h&" & parentKey & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "12", "Memo", "second")
+        Assert.Contains("<td>08:00</td><td>14:00</td><td>6.0000</td>", shown)
+        Dim saved = "FROM ""tblFamily" & kind & "ScheduleDetail"" d JOIN ""tblFamily" & kind & "Schedule"" s USING (""Family" & kind & "ScheduleID"") WHERE s.""Family" & kind & "ID"" = " & parent
+        Assert.Equal("12.0000 second 6.0000", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", s.""Memo"", d.""Hours"") " & saved))
+        If kind = "Employment" Then Assert.Equal("2,4", Sql("SELECT string_agg(""DayID""::text, ',' ORDER BY ""DayID"") FROM ""tblFamilyEmploymentScheduleDetailDay"" JOIN ""tblFamilyEmploymentScheduleDetail"" USING (""FamilyEmploymentScheduleDetailID"") JOIN ""tblFamilyEmploymentSchedule"" USING (""FamilyEmploymentScheduleID"") WHERE ""FamilyEmploymentID"" = " & parent))
+        Assert.Contains("second", Site.GetPage(screen & "List?Header=h&" & parentKey))
+
+        Site.Post("/CaseManagement/Family" & kind & "ScheduleDetail/Delete?" & schedule & "&" & Regex.Match(shown, "Family" & kind & "ScheduleDetailID=\d+").Value)
+        Assert.DoesNotContain("<td>08:00</td>", Site.Post(screen & "Update?Header=h&" & parentKey & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "12", "Memo", "second"))
+        Assert.Equal(0L, CLng(Sql("SELECT count(*) " & saved)))
+        Site.Post(screen & "Delete?" & schedule)
+        Assert.DoesNotContain("second", Site.GetPage(screen & "List?Header=h&" & parentKey))
+    End Sub
+
+    ''' <summary>The contacts of an employment or a school (generic screens under their parent): added, listed, deleted.</summary>
+    <Theory>
+    <InlineData("Employment", "CompanyName", "FamilyEmploymentContacts")>
+    <InlineData("School", "Name", "FamilySchoolContact")>
+    Public Sub ContactsOfEmploymentAndSchoolAreAddedAndDeleted(kind As String, nameField As String, controller As String)
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim parent = AddEmploymentOrSchool(kind, nameField)
+        Dim contact = "Contact " & TestData.UniqueText()
+        Site.Post("/CaseManagement/" & controller & "/Create?parentId=" & parent, "Family" & kind & "ID", parent.ToString(), "ContactTypeID", "1", "ContactName", contact, "PhoneNumber", "5550001111")
+        Dim list = Site.GetPage("/CaseManagement/" & controller & "/ListContent?parentId=" & parent)
+        Assert.Contains(contact, list)
+        Site.Post("/CaseManagement/" & controller & "/Delete/" & Regex.Match(list, "/Edit/(\d+)").Groups(1).Value & "?parentId=" & parent)
+        Assert.DoesNotContain(contact, Site.GetPage("/CaseManagement/" & controller & "/ListContent?parentId=" & parent))
     End Sub
 End Class

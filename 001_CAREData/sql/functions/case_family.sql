@@ -535,3 +535,65 @@ LANGUAGE sql STABLE AS $$
            to_char(l.lockdate, 'FMMM/FMDD/YYYY')
     FROM (SELECT max(q."EffectiveDate") AS lockdate FROM "tblFENVARIO8501Queue" q WHERE q."FamilyID" = "criFamilyID") l
 $$;
+
+-- The employment and school schedule screens edit a working copy of a schedule's day/time lines
+-- (tmpFamily<kind>ScheduleDetail and its Day rows, each line remembering its source): cf_ScheduleToTemp copies the
+-- schedule's lines afresh into it (Show, RefreshTempSched), cf_ScheduleFromTemp writes it back on Update (lines
+-- removed from the copy deleted, changed ones updated, new ones added, each line's days replaced by the copy's).
+-- The employment copy's day rows take their keys from the FamilyEmploymentScheduleDay counter, as the screen does.
+CREATE OR REPLACE FUNCTION "cf_ScheduleToTemp"(kind text, scheduleid integer, dayid text)
+RETURNS void
+LANGUAGE plpgsql AS $$
+BEGIN
+    EXECUTE format('DELETE FROM "tmpFamily%1$sScheduleDetailDay" dd USING "tmpFamily%1$sScheduleDetail" t
+                    WHERE dd."Family%1$sScheduleDetailID" = t."Family%1$sScheduleDetailID" AND t."Family%1$sScheduleID" = $1;
+                    DELETE FROM "tmpFamily%1$sScheduleDetail" t WHERE t."Family%1$sScheduleID" = $1', kind) USING scheduleid;
+    EXECUTE format('INSERT INTO "tmpFamily%1$sScheduleDetail" ("SourceFamily%1$sScheduleDetailID", "Family%1$sScheduleID", "Variable",
+                        "StartTime", "StopTime", "Hours", "WeeklyHours")
+                    SELECT d."Family%1$sScheduleDetailID", d."Family%1$sScheduleID", d."Variable", d."StartTime", d."StopTime", d."Hours", d."WeeklyHours"
+                    FROM "tblFamily%1$sScheduleDetail" d WHERE d."Family%1$sScheduleID" = $1 ORDER BY d."Family%1$sScheduleDetailID"', kind) USING scheduleid;
+    EXECUTE format('INSERT INTO "tmpFamily%1$sScheduleDetailDay" ("Family%1$sScheduleDetailDayID", "Family%1$sScheduleDetailID", "DayID")
+                    SELECT %2$s, t."Family%1$sScheduleDetailID", dd."DayID"
+                    FROM "tblFamily%1$sScheduleDetailDay" dd JOIN "tmpFamily%1$sScheduleDetail" t ON t."SourceFamily%1$sScheduleDetailID" = dd."Family%1$sScheduleDetailID"
+                    WHERE t."Family%1$sScheduleID" = $1', kind, dayid) USING scheduleid;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "cf_ScheduleFromTemp"(kind text, scheduleid integer)
+RETURNS void
+LANGUAGE plpgsql AS $$
+DECLARE
+    t record;
+    newid integer;
+BEGIN
+    EXECUTE format('DELETE FROM "tblFamily%1$sScheduleDetailDay" dd USING "tblFamily%1$sScheduleDetail" d
+                    WHERE dd."Family%1$sScheduleDetailID" = d."Family%1$sScheduleDetailID" AND d."Family%1$sScheduleID" = $1;
+                    DELETE FROM "tblFamily%1$sScheduleDetail" d WHERE d."Family%1$sScheduleID" = $1 AND NOT EXISTS (SELECT 1 FROM "tmpFamily%1$sScheduleDetail" x
+                        WHERE x."Family%1$sScheduleID" = $1 AND x."SourceFamily%1$sScheduleDetailID" = d."Family%1$sScheduleDetailID")', kind) USING scheduleid;
+    FOR t IN EXECUTE format('SELECT x."Family%1$sScheduleDetailID" AS id, x."SourceFamily%1$sScheduleDetailID" AS source, x.* FROM "tmpFamily%1$sScheduleDetail" x
+                             WHERE x."Family%1$sScheduleID" = $1 ORDER BY 1', kind) USING scheduleid LOOP
+        EXECUTE format('UPDATE "tblFamily%1$sScheduleDetail" d SET "Variable" = $2, "StartTime" = $3, "StopTime" = $4, "Hours" = $5, "WeeklyHours" = $6
+                        WHERE d."Family%1$sScheduleDetailID" = $1 AND d."Family%1$sScheduleID" = $7 RETURNING d."Family%1$sScheduleDetailID"', kind)
+            INTO newid USING t.source, t."Variable", t."StartTime", t."StopTime", t."Hours", t."WeeklyHours", scheduleid;
+        IF newid IS NULL THEN
+            EXECUTE format('INSERT INTO "tblFamily%1$sScheduleDetail" ("Family%1$sScheduleID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours")
+                            VALUES ($1, $2, $3, $4, $5, $6) RETURNING "Family%1$sScheduleDetailID"', kind)
+                INTO newid USING scheduleid, t."Variable", t."StartTime", t."StopTime", t."Hours", t."WeeklyHours";
+            EXECUTE format('UPDATE "tmpFamily%1$sScheduleDetail" x SET "SourceFamily%1$sScheduleDetailID" = $1 WHERE x."Family%1$sScheduleDetailID" = $2', kind) USING newid, t.id;
+        END IF;
+        EXECUTE format('INSERT INTO "tblFamily%1$sScheduleDetailDay" ("Family%1$sScheduleDetailID", "DayID")
+                        SELECT $1, dd."DayID" FROM "tmpFamily%1$sScheduleDetailDay" dd WHERE dd."Family%1$sScheduleDetailID" = $2', kind) USING newid, t.id;
+    END LOOP;
+END
+$$;
+
+-- FamilyEmploymentRepository / FamilySchoolRepository MoveToTemp and MoveFromTemp.
+CREATE OR REPLACE FUNCTION "spTransferFamilyEmploymentScheduleToTemp"("criFamilyEmploymentScheduleID" integer DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleToTemp"('Employment', "criFamilyEmploymentScheduleID", '"spGetNextID"(''FamilyEmploymentScheduleDay'')') $$;
+CREATE OR REPLACE FUNCTION "spTransferFamilyEmploymentScheduleFromTemp"("criFamilyEmploymentScheduleID" integer DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleFromTemp"('Employment', "criFamilyEmploymentScheduleID") $$;
+CREATE OR REPLACE FUNCTION "spTransferFamilySchoolScheduleToTemp"("criFamilySchoolScheduleID" integer DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleToTemp"('School', "criFamilySchoolScheduleID",
+    'nextval(pg_get_serial_sequence(''"tmpFamilySchoolScheduleDetailDay"'', ''FamilySchoolScheduleDetailDayID''))') $$;
+CREATE OR REPLACE FUNCTION "spTransferFamilySchoolScheduleFromTemp"("criFamilySchoolScheduleID" integer DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleFromTemp"('School', "criFamilySchoolScheduleID") $$;

@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<% Html.RenderPartial("_FamilySchedule", Model) %>
