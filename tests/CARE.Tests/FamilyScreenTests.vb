@@ -356,4 +356,66 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/" & controller & "/Delete/" & Regex.Match(list, "/Edit/(\d+)").Groups(1).Value & "?parentId=" & parent)
         Assert.DoesNotContain(contact, Site.GetPage("/CaseManagement/" & controller & "/ListContent?parentId=" & parent))
     End Sub
+
+    ''' <summary>A service need's week schedules: one added from AddSchedule's form with a day line, a line added and one
+    ''' changed through the edit form, a line and then the schedule deleted.</summary>
+    <Fact>
+    Public Sub ServiceNeedScheduleLinesAreAddedChangedAndDeleted()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING")
+        Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('In school', 'S', false) RETURNING ""NeedStatusID"""))
+        Dim id = AddFamily("Sched" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "College")
+        Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+        Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
+        Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
+        Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
+                  "RowCount", "1", "Hours1", "4", "StartTime1", "09:00", "StopTime1", "13:00", "Tuesday1", "true")
+        Dim scheduleID = Sql("SELECT ""FamilyServiceNeedScheduleID"" FROM ""tblFamilyServiceNeedSchedule"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
+        Dim lines = "SELECT string_agg(concat_ws(' ', ""Hours"", ""Monday"", ""Tuesday"", ""Friday""), ',' ORDER BY ""FamilyServiceNeedScheduleDetailID"") FROM ""tblFamilyServiceNeedScheduleDetail"" WHERE ""FamilyServiceNeedScheduleID"" = " & scheduleID
+        Assert.Equal("4.0000 f t f", Sql(lines))
+
+        Dim edit = Site.GetPage(screen & "EditSchedule/" & scheduleID & "?parentId=" & needID)
+        Dim lineID = Regex.Match(edit, "name=""id"" value=""(\d+)""").Groups(1).Value
+        Site.Post(screen & "UpdateSchedule", "NeedID", needID, "NeedScheduleID", scheduleID, "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "24", "Memo", "term",
+                  "RowCount", "1", "Hours1", "2", "StartTime1", "14:00", "StopTime1", "16:00", "Friday1", "true")
+        Site.Post(screen & "UpdateDetail", "id", lineID, "Hours", "5", "StartTime", "08:00", "StopTime", "13:00", "Monday", "true", "WeeklyHours", "24")
+        Assert.Equal("5.0000 t f f,2.0000 f f t", Sql(lines))
+        Assert.Contains("""result"":true", Site.Post(screen & "DeleteDetail/" & lineID))
+        Assert.Equal("2.0000 f f t", Sql(lines))
+        Site.Post(screen & "Delete/" & scheduleID & "?parentId=" & needID)
+        Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeedSchedule"" WHERE ""FamilyServiceNeedID"" = " & needID)))
+    End Sub
+
+    ''' <summary>With the FamilyDivisionHistory option on, moving a family to another division keeps its record as it stood
+    ''' (the old division) with the transfer date, listed on the division history tab.</summary>
+    <Fact>
+    Public Sub DivisionChangeKeepsTheDivisionHistory()
+        Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'FamilyDivisionHistory'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('FamilyDivisionHistory', '1')")
+        Dim division = CInt(Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Moved to', false, false) RETURNING ""DivisionID"""))
+        Dim lastName = "Div" & TestData.UniqueText()
+        Dim id = AddFamily(lastName)
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1")
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", division.ToString(), "DivisionTransferDate", "03/01/2026")
+        Assert.Equal("1 2026-03-01 " & lastName, Sql("SELECT concat_ws(' ', ""DivisionID"", ""TransferDate""::date, ""PrimaryLastName"") FROM ""tblFamilyDivisionHistory"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains("<td>3/1/2026</td><td>" & id & "</td>", Site.GetPage("/CaseManagement/Family/DivisionHistory/" & id))
+    End Sub
+
+    ''' <summary>An ST109 provider-vacancy referral under a notice: added (its phone kept as digits), changed and deleted.</summary>
+    <Fact>
+    Public Sub ST109ReferralIsAddedChangedAndDeleted()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("St109" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", "ST109", "FamilyNOATypeID", "5")
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id).ToString()
+        Dim screen = "/CaseManagement/FamilyNOA_DALLAFEN_TALREVAN_ST109/"
+        Dim fields = {"FamilyNOAID", noa, "Providername", "Sunny Care", "DueDate", "04/01/2026", "Contactname", "Sue", "Phonenumber", "(555) 222-3333", "VacancyDate", "03/20/2026"}
+        Site.Post(screen & "Create?parentId=" & noa, fields)
+        Dim referral = Sql("SELECT ""FamilyNOAST109ID"" || ' ' || ""Phonenumber"" FROM ""tlnkFamilyNOA_TALREVAN_ST109"" WHERE ""FamilyNOAID"" = " & noa).ToString().Split(" "c)
+        Assert.Equal("5552223333", referral(1))
+        fields(3) = "Rainy Care"
+        Site.Post(screen & "Update/" & referral(0) & "?parentId=" & noa, fields)
+        Assert.Contains("Rainy Care", Site.GetPage(screen & "ListContent?parentId=" & noa))
+        Site.Post(screen & "Delete/" & referral(0) & "?parentId=" & noa)
+        Assert.DoesNotContain("Rainy Care", Site.GetPage(screen & "ListContent?parentId=" & noa))
+    End Sub
 End Class

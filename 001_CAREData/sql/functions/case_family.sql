@@ -597,3 +597,39 @@ RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleToTemp"('School', "criFamilyS
     'nextval(pg_get_serial_sequence(''"tmpFamilySchoolScheduleDetailDay"'', ''FamilySchoolScheduleDetailDayID''))') $$;
 CREATE OR REPLACE FUNCTION "spTransferFamilySchoolScheduleFromTemp"("criFamilySchoolScheduleID" integer DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$ SELECT "cf_ScheduleFromTemp"('School', "criFamilySchoolScheduleID") $$;
+
+-- FamilyRepository.CreateDivisionHistory (Case information saved with another division, the FamilyDivisionHistory
+-- option on): the family's record as it stands before the change, kept with the transfer date, its primary
+-- specialist and the user who made it.
+CREATE OR REPLACE FUNCTION "sinsFamilyDivisionHistory"("criFamilyID" integer DEFAULT NULL, "criTransferDate" timestamp DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyDivisionHistory" ("TransferDate", "SpecialistID", "EntryUserID", "EntryDate", "FamilyID", "FirstServedDate", "CertStartDate", "CertStopDate", "TermDate", "PrimaryRelationshipID",
+        "PrimaryFirstName", "PrimaryLastName", "PrimarySSN", "PrimaryDOB", "PrimaryGenderID", "PrimaryEthnicityID",
+        "PrimaryNativeLanguageID", "PrimaryHomePhone", "PrimaryAttendanceCode", "PrimaryBillingCategoryID",
+        "SecondaryRelationshipID", "SecondaryFirstName", "SecondaryLastName", "SecondarySSN", "SecondaryDOB",
+        "SecondaryGenderID", "SecondaryEthnicityID", "SecondaryNativeLanguageID", "SecondaryHomePhone",
+        "SecondaryAttendanceCode", "SecondaryBillingCategoryID", "Address1", "Address2", "City", "State", "ZipCode",
+        "MailAddress1", "MailAddress2", "MailCity", "MailState", "MailZipCode", "PrimaryEmailAddress",
+        "SecondaryEmailAddress", "FIPSCountyID", "WaiveFee", "Spanish", "SingleParent", "CaseNumber", "PID",
+        "FoodProgramCaseNumber", "CalWORKsID", "FDPIRID", "KINGAPID", "PaymentPlanDate", "FamilyWaitingListID",
+        "DivisionID", "SSNConsent", "Certified", "FamilyFeeSchedule", "CashAidTermDate", "IneligibilityDate",
+        "Stage1Date", "Stage2Date", "Stage3Date", "DiversionDate", "Stage1Stop", "Stage2Stop", "Stage3Stop", "OnAid",
+        "NoLongerOnAid", "TwoParent", "TerminationReasonID", "IntakeIDP1", "IntakeIDP2", "UpdateUserID", "UpdateDate")
+    SELECT "criTransferDate", (SELECT s."SpecialistID" FROM "tlnkFamilySpecialist" s WHERE s."FamilyID" = f."FamilyID" ORDER BY s."PrimarySpecialist" DESC, s."FamilySpecialistID" LIMIT 1),
+        nullif(current_setting('care.user_id', true), '')::integer, localtimestamp, f."FamilyID", f."FirstServedDate", f."CertStartDate", f."CertStopDate", f."TermDate",
+        f."PrimaryRelationshipID", f."PrimaryFirstName", f."PrimaryLastName", f."PrimarySSN", f."PrimaryDOB",
+        f."PrimaryGenderID", f."PrimaryEthnicityID", f."PrimaryNativeLanguageID", f."PrimaryHomePhone",
+        f."PrimaryAttendanceCode", f."PrimaryBillingCategoryID", f."SecondaryRelationshipID", f."SecondaryFirstName",
+        f."SecondaryLastName", f."SecondarySSN", f."SecondaryDOB", f."SecondaryGenderID", f."SecondaryEthnicityID",
+        f."SecondaryNativeLanguageID", f."SecondaryHomePhone", f."SecondaryAttendanceCode",
+        f."SecondaryBillingCategoryID", f."Address1", f."Address2", f."City", f."State", f."ZipCode",
+        f."MailAddress1", f."MailAddress2", f."MailCity", f."MailState", f."MailZipCode", f."PrimaryEmailAddress",
+        f."SecondaryEmailAddress", f."FIPSCountyID", f."WaiveFee", f."Spanish", f."SingleParent", f."CaseNumber",
+        f."PID", f."FoodProgramCaseNumber", f."CalWORKsID", f."FDPIRID", f."KINGAPID", f."PaymentPlanDate",
+        f."FamilyWaitingListID", f."DivisionID", f."SSNConsent", f."Certified", f."FamilyFeeSchedule",
+        f."CashAidTermDate", f."IneligibilityDate", f."Stage1Date", f."Stage2Date", f."Stage3Date", f."DiversionDate",
+        f."Stage1Stop", f."Stage2Stop", f."Stage3Stop", f."OnAid", f."NoLongerOnAid", f."TwoParent",
+        f."TerminationReasonID", f."IntakeIDP1", f."IntakeIDP2", f."UpdateUserID", f."UpdateDate"
+    FROM "tblFamily" f WHERE f."FamilyID" = "criFamilyID"
+$$;

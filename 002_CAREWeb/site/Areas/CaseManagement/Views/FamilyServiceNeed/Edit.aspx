@@ -2,5 +2,8 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Edit service need</h2>
     <% Html.RenderPartial("_NeedForm", Model) %>
+    <h3>Schedules</h3>
+    <p><%= Html.ActionLink("Add a schedule", "AddSchedule", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}, Nothing) %></p>
+    <% Html.RenderAction("ListContent", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}) %>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>

@@ -25,15 +25,6 @@
     <p><input type="hidden" name="ContactRowCount" value="1" />New contact: <input type="text" name="ContactName1" />
        type ID <input type="text" name="ContactTypeID1" />
        phone <input type="text" name="PhoneNumber1" /> ext. <input type="text" name="Extension1" /></p>
-    <% If adding Then %>
-    <h4>Schedule</h4>
-    <p><label><input type="checkbox" name="HasSchedule" value="1" /> Add a schedule</label> effective <input type="text" name="EffectiveDate" />
-       weekly hours <input type="text" name="WeeklyHoursTotal" /> memo <input type="text" name="Memo" /><input type="hidden" name="RowCount" value="1" /></p>
-    <p>Day line: hours <input type="text" name="Hours1" /> from <input type="text" name="StartTime1" /> to <input type="text" name="StopTime1" />
-       <% For Each dayName In {"Variable", "Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday"} %>
-       <label><input type="checkbox" name="<%= dayName %>1" value="true" /> <%= dayName %></label>
-       <% Next %>
-       travel <input type="text" name="StartTravelTime1" /> / <input type="text" name="EndTravelTime1" /></p>
-    <% End If %>
+    <% If adding Then Html.RenderPartial("_ScheduleInfo", New CAREData.FamilyServiceNeedSchedule) %>
     <input type="submit" value="Save" />
 </form>
