@@ -436,7 +436,11 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
 
--- reports-c: the security object that the family fee payment receipt report names.
+-- reports-c: the security object that the family fee payment receipt report names, and the family fee statement's
+-- layout (0: the standard statement), which the statement report compares without a default.
+INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'FamilyFeeStatement', '0'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'FamilyFeeStatement');
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');
@@ -505,8 +509,9 @@ INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
--- reports-d: the system options that the pre-voucher report reads without a default (the standard payment entry
--- pre-voucher format; the pre-voucher error check off).
+-- reports-d: the system options that the pre-voucher, nine data elements and 9600 reports read without a default
+-- (the standard formats; switches off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
-    SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False')) v(n, v)
+    SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
+        ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);

@@ -65,7 +65,10 @@ Public Class ReportsDTests
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport_CenterBased", "ProviderID={P}&StartDate=03/01/2026&StopDate=03/31/2026", "Kid{T}, Kim|3/1/2022|4|2")>
     <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
     <InlineData("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch", "Kid{T}|Free {T}|X|A|27")>
-    Public Sub J181_J184_J185_J186_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    <InlineData("/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026", "Pat Fam{T}|Kim Kid{T}|8.0000|[X]  Working|2400.0000|Acme {T}|9:00:00 AM|5:00:00 PM|Provider {T}|50.0000")>
+    <InlineData("/Reports/MELRATIA9600Report/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "CASE{T}|Pat Fam{T}|$2,400.00|Acme {T}|8.0000|Provider {T}")>
+    <InlineData("/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "Pat Fam{T}|Acme {T}|8.0000|Provider {T}")>
+    Public Sub J181_J184_J185_J186_J188_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 
@@ -106,8 +109,8 @@ Public Class ReportsDTests
 
     <Fact>
     Public Sub J203_ProjectionSummary_ActualAndRemaining()
-        ' Paid 1234.56 + 550 since July; April to June remain at the schedule's full-time rate of 50 a month.
-        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|150.0000|0")
+        ' Paid 1234.56 + 550 since July, 300 queued; April to June remain at the schedule's full-time rate of 50 a month.
+        AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|300.0000|150.0000")
     End Sub
 
     <Fact>
@@ -168,6 +171,19 @@ Public Class ReportsDTests
     Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
         AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
         Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
+    End Sub
+
+    <Theory>
+    <InlineData("0", "Payee {T}|AP{T}|April 2026|550.0000")>
+    <InlineData("1", "Payee {T}|99-{T}|Program {T}|600.0000|50.0000|550.0000")>
+    <InlineData("2", "Fam{T}, Pat|Kid{T}, Kim|5.0000|600.0000|50.0000|550.0000")>
+    <InlineData("3", "Payee {T}|Fam{T}, Pat|Kid{T}, Kim|550.0000|50.0000")>
+    <InlineData("4", "April 2026|600.0000|50.0000|550.0000")>
+    <InlineData("5", "Program {T}|600.0000|50.0000|550.0000")>
+    Public Sub J194_PaymentInvoiceVoucherLayouts_FeesTakenOffTheCost(format As String, texts As String)
+        ' April's voucher pays 550 for March, whose family fee is 50: the cost of care is 600.
+        AssertPdf(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
+                         "&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026"), texts)
     End Sub
 
     <Fact>
