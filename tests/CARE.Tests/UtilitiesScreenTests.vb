@@ -180,7 +180,7 @@ Public Class UtilitiesScreenTests
 
     <Fact>
     Public Sub ADivisionsFamilyFeesAreArchived()
-        Dim divisionID = TestData.NextID("DivisionID")
+        Dim divisionID = CInt(Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('T', 'Test', false, false) RETURNING ""DivisionID"""))
         Dim familyID = NewFamily(Nothing, divisionID)
         Sql("INSERT INTO ""tblARLedger"" (""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
             "VALUES (1, 1, '2020-03-01', @p0, 10, 1, 1, false)", familyID)
@@ -202,7 +202,7 @@ Public Class UtilitiesScreenTests
 
     <Fact>
     Public Sub AComplianceTaskBatchReachesTheDivisionsFamilies()
-        Dim divisionID = TestData.NextID("DivisionID")
+        Dim divisionID = CInt(Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('T', 'Test', false, false) RETURNING ""DivisionID"""))
         Dim familyID = NewFamily(Nothing, divisionID)
         Dim taskID = Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('Recertify', true, false, false) RETURNING ""ComplianceTaskID""").ToString()
         Assert.Contains("""result"":true", Site.Post("/Utilities/ComplianceBatch/CreateBatch", "DivisionID", divisionID.ToString(), "ComplianceTaskID", taskID,
