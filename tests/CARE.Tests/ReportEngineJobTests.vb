@@ -10,11 +10,9 @@ Imports CAREData
 Public Class ReportEngineJobTests
     Private ReadOnly Site As SiteFixture
     Private ReadOnly T As String = "E" & Guid.NewGuid().ToString("N").Substring(0, 7)
-    Private ReadOnly Session As New Net.CookieContainer
 
     Public Sub New(site As SiteFixture)
         Me.Site = site
-        site.Fetch(Session, "/Authentication/Login", SiteFixture.SignInForm(site.Fetch(Session, "/Authentication/Login", Nothing), SiteFixture.AdminPassword))
         Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", T))
     End Sub
 
@@ -32,8 +30,8 @@ Public Class ReportEngineJobTests
 
     ''' <summary>Posts a report's criteria form; the texts of the PDF that comes back.</summary>
     Private Function Report(path As String, ParamArray fields As String()) As String
-        Site.Fetch(Session, path.Substring(0, path.LastIndexOf("/"c)), Nothing)
-        Dim file = Encoding.UTF8.GetString(Site.FetchBytes(Session, path, SiteFixture.Form(fields)))
+        Site.Fetch(Site.Cookies, path.Substring(0, path.LastIndexOf("/"c)), Nothing)
+        Dim file = Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, SiteFixture.Form(fields)))
         Assert.StartsWith("%PDF", file)
         Return file
     End Function
