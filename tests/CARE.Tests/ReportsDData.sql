@@ -2,7 +2,7 @@
 -- note and two non-operational days of the provider, its GAIN number, license, maximum (4) and e-mail, an RMR alert,
 -- a direct deposit notification of two lines, the family's case number, a pending application (status PD__T__)
 -- received 2026-01-05 and completed 2026-01-25, the child's GEARS ID, physician and two polio doses, a food program
--- eligibility (family of 3 under 50,000), the income record's wages of 2400 in two calculation lines (1,500 and 900),
+-- eligibility (a food program household of 8 under 50,000), the income record's wages of 2400 in two calculation lines (1,500 and 900),
 -- the payment's export date, a second payment (voucher 7002: 550 for 5 units at 100, 10% over) for March, a family
 -- fee of 50 for March, a queued payment for March (control number Q__T__), the primary parent's employer
 -- (Acme __T__, Mondays 9 to 5) and need status, and the child's schedule on Mondays. Keys come from the identities.
@@ -39,10 +39,10 @@ BEGIN
     RETURNING "FoodProgramEligibilityStatusID" INTO id;
     DELETE FROM "tlkpFoodProgramEligibility" WHERE "EffectiveDate" = '2026-01-31';  -- an earlier test's table of that date
     INSERT INTO "tlkpFoodProgramEligibility" ("EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
-    VALUES ('2026-01-31', 3, 0, 50000, id);
+    VALUES ('2026-01-31', 8, 0, 50000, id);
     INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility",
         "InitialStateMedian", "Size", "FoodProgramSize", "IncomeTotal", "FoodProgramIncomeTotal", "Rank", "Percentile")
-    VALUES (fam, 1, '2026-01-15', 1, false, false, false, 3, 3, 2400, 28800, 12, 40.5) RETURNING "IncomeFeeID" INTO id;
+    VALUES (fam, 1, '2026-01-15', 1, false, false, false, 3, 8, 2400, 28800, 12, 40.5) RETURNING "IncomeFeeID" INTO id;
     INSERT INTO "tlkpIncomeSource" ("IncomeSource", "ApplyToSubsidy", "ApplyToFoodProgram") VALUES ('Wages __T__', true, true) RETURNING "IncomeSourceID" INTO id2;
     INSERT INTO "tlnkFamilyIncome" ("IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberName", "IncomeDescription")
     VALUES (id, id2, 2400, 'Pat Fam__T__', 'Job __T__') RETURNING "FamilyIncomeID" INTO id;

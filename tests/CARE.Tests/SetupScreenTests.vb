@@ -115,7 +115,9 @@ Public Class SetupScreenTests
         Dim created = Site.Post(FormAction(add), fields)
         Dim id = Regex.Match(created, path & "/Edit/(\d+)\?").Groups(1).Value
         Assert.True(id <> "", "Create did not show the new row: " & created)
-        Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(path))
+        ' A screen with a parent lists its rows a page at a time: the new row is found under its parent.
+        Dim list = If(parent Is Nothing, path, path & "/ListContentByEffectiveDate?DescriptionID=" & parentId)
+        Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(list))
 
         Dim edit = Site.GetPage(path & "/Edit/" & id)
         Dim changed = Filled(edit, tag, tag & "E")
@@ -124,7 +126,7 @@ Public Class SetupScreenTests
         If changed.Contains(tag & "E") Then Assert.Contains(tag & "E", updated)
 
         Assert.Contains("successfully deleted", Site.Post(path & "/Delete/" & id))
-        Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(path))
+        Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(list))
         If parent IsNot Nothing Then Site.Post("/Setup/" & parent & "/Delete/" & parentId)
     End Sub
 
