@@ -109,6 +109,9 @@ Public Class ReportsETests
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=2", "Provider {T}|Kim Kid{T}|Program {T}|$1,234.56")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=3", "Provider {T}|Kim Kid{T}|Program {T}|7001")>
     <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
+    <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|2345.6700|Provider {T}|Program {T}")>
+    <InlineData("RosterReport/ExportReport", "ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1", "Provider {T}|Kid{T}, Kim")>
+    <InlineData("StatusNoteReport/ExportDisplayReport", "ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026", "Pat Fam{T}|Moving {T}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -120,7 +123,8 @@ Public Class ReportsETests
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
                           "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
-                          "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1"}
+                          "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1",
+                          "SSAMonthlyChildCareReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -197,6 +201,19 @@ Public Class ReportsETests
         End Try
         AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
                          "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J226_J230_ExportsHoldTheRows()
+        Dim csv = Report("/Reports/SSAMonthlyChildCareReport/ExportReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&" &
+                         "ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1&isExcelExport=1")
+        Assert.Contains(Fill(",{Fam},{Kid},Fam{T},Pat,2 Oak St,True,English,,2345.6700,3,"), csv)
+        Site.GetPage("/Reports/SchoolDistrictReport")
+        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/SchoolDistrictReport/ExportReport", "ID=0")))
+            Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) c.Text).ToList()
+            Assert.Contains("School " & T, cells)
+            Assert.Contains("District " & T, cells)
+        End Using
     End Sub
 
     <Fact>

@@ -1508,3 +1508,126 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(p."ProviderAPID", '') = '' OR coalesce(p."TaxID", '') = '' OR coalesce(coalesce(p."MailAddress1", p."Address1"), '') = '')
     ORDER BY l."BatchID", l."VoucherID"
 $$;
+
+-- J230: the SSA monthly child care listing: each child's schedules in the schedule dates with the family (main or mailing
+-- address), its latest income and fee, and the provider; narrowed by the family, child, provider, program (one, or a
+-- comma-separated list), division, specialist, ZIP code, single-parent, Spanish, agency-owned center, child age, income,
+-- rank and size criteria, the others being taken as given; sorted by rank (SortBy) or family name.
+CREATE OR REPLACE FUNCTION "srptSSAMonthlyChildCare"("criDivisionID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criFamilyStatusID" double precision DEFAULT NULL, "criFamilyStatusFrom" timestamp DEFAULT NULL, "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" double precision DEFAULT NULL, "criNativeLanguageID" double precision DEFAULT NULL, "criSpanish" double precision DEFAULT NULL,
+    "criSingleParent" double precision DEFAULT NULL, "criNeedStatusID" double precision DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL, "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" double precision DEFAULT NULL, "criTANF" double precision DEFAULT NULL, "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL, "criCashAidTermDateFrom" timestamp DEFAULT NULL, "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL, "criFirstServedTo" timestamp DEFAULT NULL, "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL, "criCertStopFrom" timestamp DEFAULT NULL, "criCertStopTo" timestamp DEFAULT NULL,
+    "criFamilyTermShow" double precision DEFAULT NULL, "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL, "criIneligibilityDateTo" timestamp DEFAULT NULL, "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL, "criRankFrom" double precision DEFAULT NULL, "criRankTo" double precision DEFAULT NULL,
+    "criSizeFrom" double precision DEFAULT NULL, "criSizeTo" double precision DEFAULT NULL, "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL, "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criProgramID" text DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criSpecialNeeds" double precision DEFAULT NULL,
+    "criExceptionalNeeds" double precision DEFAULT NULL, "criSeverelyHandicapped" double precision DEFAULT NULL,
+    "criChildStatusID" double precision DEFAULT NULL, "criChildStatusFrom" timestamp DEFAULT NULL, "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" double precision DEFAULT NULL, "criAgencyOwnedCenter" double precision DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL, "criChildAgeTo" numeric DEFAULT NULL, "criChildTermShow" double precision DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL, "criChildTermTo" timestamp DEFAULT NULL, "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL, "criChildLOAStopFrom" timestamp DEFAULT NULL, "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT NULL, "criChildEthnicityID" double precision DEFAULT NULL,
+    "criChildRaceID" double precision DEFAULT NULL, "criSchoolID" double precision DEFAULT NULL, "criSchoolTrackID" double precision DEFAULT NULL,
+    "criProviderID" double precision DEFAULT NULL, "criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" double precision DEFAULT NULL, "criUseMainAddress" double precision DEFAULT NULL, "criExport" double precision DEFAULT NULL,
+    "criSSAMonthlyChildCareID" double precision DEFAULT NULL, "criSSAMonthlyChildCareStatusID" double precision DEFAULT NULL,
+    "criSSAMonthlyChildCareStatusFrom" timestamp DEFAULT NULL, "criSSAMonthlyChildCareStatusTo" timestamp DEFAULT NULL,
+    "criSSAMonthlyChildCareTermShow" double precision DEFAULT NULL, "criSSAMonthlyChildCareTermFrom" timestamp DEFAULT NULL,
+    "criSSAMonthlyChildCareTermTo" timestamp DEFAULT NULL, "criSortBy" boolean DEFAULT NULL, "criReportFormat" double precision DEFAULT NULL)
+RETURNS TABLE ("AgencyHeader" text, "FamilyID" integer, "CAREID" integer, "PrimaryLastName" text, "PrimaryFirstName" text, "FamilyAddress1" text,
+               "SingleParent" boolean, "FamilyLanguage" text, "FamilyTermDate" timestamp, "FamilyMonthlyIncome" numeric, "FamilySize" smallint, "FTFee" numeric,
+               "PTFee" numeric, "FamilyTerminationReason" text, "NeedStatus" text, "HomePhone" text, "CasestartDate" timestamp, "CasetermDate" timestamp,
+               "Childage" integer, "ChildTerminationReason" text, "ChildFirstName" text, "ChildEthnicity" text, "Race" text, "BirthDate" timestamp,
+               "ChildTermDate" timestamp, "Program" text, "ProviderName" text, "ProviderID" integer, "ProviderType" text, "careperiodstart" timestamp,
+               "careperiodend" timestamp, "MaxWeeklyHours" numeric, "carehoursregular" numeric, "carehoursvacation" numeric, "ProviderAddress1" text,
+               "ChildGender" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "FamilyCity" text, "FamilyState" text,
+               "FamilyZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT "AgencyName" FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1), f."FamilyID", c."ChildID", f."PrimaryLastName", f."PrimaryFirstName",
+           CASE WHEN coalesce("criUseMainAddress", 1) = 1 THEN f."Address1" ELSE coalesce(f."MailAddress1", f."Address1") END, f."SingleParent",
+           CASE WHEN f."Spanish" THEN 'Spanish' ELSE 'English' END, f."TermDate", h."IncomeTotal", h."Size", d."FullTimeCoPay", d."PartTimeCoPay", NULL::text,
+           NULL::text, f."PrimaryHomePhone", f."CertStartDate", f."TermDate", extract(year FROM age(coalesce("criScheduleDateTo", current_date), c."BirthDate"))::int,
+           NULL::text, c."FirstName", NULL::text, NULL::text, c."BirthDate", c."TermDate", g."ProgramName", p."ProviderName", p."ProviderID", pt."ProviderType",
+           s."StartDate", s."StopDate", greatest(s."WeeklyHoursRegular", s."WeeklyHoursVacation"), s."WeeklyHoursRegular", s."WeeklyHoursVacation",
+           p."Address1", NULL::text, p."City", p."State", p."ZipCode",
+           CASE WHEN coalesce("criUseMainAddress", 1) = 1 THEN f."City" ELSE coalesce(f."MailCity", f."City") END,
+           CASE WHEN coalesce("criUseMainAddress", 1) = 1 THEN f."State" ELSE coalesce(f."MailState", f."State") END,
+           CASE WHEN coalesce("criUseMainAddress", 1) = 1 THEN f."ZipCode" ELSE coalesce(f."MailZipCode", f."ZipCode") END
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = (SELECT min(x."ScheduleDetailID") FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID")
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = d."ProgramID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+      AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND (coalesce("criProviderTypeID", 0) = 0 OR p."ProviderTypeID" = "criProviderTypeID")
+      AND (coalesce("criProgramID", '') IN ('', '0') OR EXISTS (SELECT 1 FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID"
+             AND x."ProgramID"::text = ANY (string_to_array(replace("criProgramID", ' ', ''), ','))))
+      AND "rptbScheduleInProgram"(s."ScheduleID", 0, "criProgramGroupID")
+      AND (coalesce("criSpecialistID", 0) = 0 OR (SELECT "SpecialistID" FROM "rptbSpecialist"(f."FamilyID")) = "criSpecialistID")
+      AND ("criZipCodeFrom" IS NULL OR f."ZipCode" >= "criZipCodeFrom") AND ("criZipCodeTo" IS NULL OR f."ZipCode" <= "criZipCodeTo")
+      AND "rpteYesNo"(f."SingleParent", nullif("criSingleParent", 0) - 1) AND "rpteYesNo"(f."Spanish", nullif("criSpanish", 0) - 1)
+      AND (coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
+      AND ("criChildAgeFrom" IS NULL OR extract(year FROM age(coalesce("criScheduleDateTo", current_date), c."BirthDate")) >= "criChildAgeFrom")
+      AND ("criChildAgeTo" IS NULL OR extract(year FROM age(coalesce("criScheduleDateTo", current_date), c."BirthDate")) <= "criChildAgeTo")
+      AND (coalesce("criIncomeTotalFrom", 0) = 0 OR h."IncomeTotal" >= "criIncomeTotalFrom") AND (coalesce("criIncomeTotalTo", 0) = 0 OR h."IncomeTotal" <= "criIncomeTotalTo")
+      AND (coalesce("criRankFrom", 0) = 0 OR h."Rank" >= "criRankFrom") AND (coalesce("criRankTo", 0) = 0 OR h."Rank" <= "criRankTo")
+      AND (coalesce("criSizeFrom", 0) = 0 OR h."Size" >= "criSizeFrom") AND (coalesce("criSizeTo", 0) = 0 OR h."Size" <= "criSizeTo")
+      AND ("criScheduleDateTo" IS NULL OR s."StartDate" <= "criScheduleDateTo") AND ("criScheduleDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleDateFrom") >= "criScheduleDateFrom")
+    ORDER BY CASE WHEN "criSortBy" THEN h."Rank" END, f."PrimaryLastName", f."PrimaryFirstName", c."FirstName", s."StartDate"
+$$;
+
+-- J230: the same listing when the program comes as a number (the export sends ProgramID, the report a list).
+CREATE OR REPLACE FUNCTION "srptSSAMonthlyChildCare"("criDivisionID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
+    "criFamilyStatusID" double precision DEFAULT NULL, "criFamilyStatusFrom" timestamp DEFAULT NULL, "criFamilyStatusTo" timestamp DEFAULT NULL,
+    "criEthnicityID" double precision DEFAULT NULL, "criNativeLanguageID" double precision DEFAULT NULL, "criSpanish" double precision DEFAULT NULL,
+    "criSingleParent" double precision DEFAULT NULL, "criNeedStatusID" double precision DEFAULT NULL,
+    "criNeedStatusStartDate" timestamp DEFAULT NULL, "criNeedStatusStopDate" timestamp DEFAULT NULL,
+    "criEligibilityID" double precision DEFAULT NULL, "criTANF" double precision DEFAULT NULL, "criZipCodeFrom" text DEFAULT NULL,
+    "criZipCodeTo" text DEFAULT NULL, "criCashAidTermDateFrom" timestamp DEFAULT NULL, "criCashAidTermDateTo" timestamp DEFAULT NULL,
+    "criFirstServedFrom" timestamp DEFAULT NULL, "criFirstServedTo" timestamp DEFAULT NULL, "criCertStartFrom" timestamp DEFAULT NULL,
+    "criCertStartTo" timestamp DEFAULT NULL, "criCertStopFrom" timestamp DEFAULT NULL, "criCertStopTo" timestamp DEFAULT NULL,
+    "criFamilyTermShow" double precision DEFAULT NULL, "criFamilyTermFrom" timestamp DEFAULT NULL, "criFamilyTermTo" timestamp DEFAULT NULL,
+    "criIneligibilityDateFrom" timestamp DEFAULT NULL, "criIneligibilityDateTo" timestamp DEFAULT NULL, "criIncomeTotalFrom" numeric DEFAULT NULL,
+    "criIncomeTotalTo" numeric DEFAULT NULL, "criRankFrom" double precision DEFAULT NULL, "criRankTo" double precision DEFAULT NULL,
+    "criSizeFrom" double precision DEFAULT NULL, "criSizeTo" double precision DEFAULT NULL, "criPercentileFrom" numeric DEFAULT NULL,
+    "criPercentileTo" numeric DEFAULT NULL, "criCurrentFeeEffectiveDateFrom" timestamp DEFAULT NULL,
+    "criCurrentFeeEffectiveDateTo" timestamp DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criSpecialNeeds" double precision DEFAULT NULL,
+    "criExceptionalNeeds" double precision DEFAULT NULL, "criSeverelyHandicapped" double precision DEFAULT NULL,
+    "criChildStatusID" double precision DEFAULT NULL, "criChildStatusFrom" timestamp DEFAULT NULL, "criChildStatusTo" timestamp DEFAULT NULL,
+    "criProtectiveServices" double precision DEFAULT NULL, "criAgencyOwnedCenter" double precision DEFAULT NULL,
+    "criChildAgeFrom" numeric DEFAULT NULL, "criChildAgeTo" numeric DEFAULT NULL, "criChildTermShow" double precision DEFAULT NULL,
+    "criChildTermFrom" timestamp DEFAULT NULL, "criChildTermTo" timestamp DEFAULT NULL, "criChildLOAStartFrom" timestamp DEFAULT NULL,
+    "criChildLOAStartTo" timestamp DEFAULT NULL, "criChildLOAStopFrom" timestamp DEFAULT NULL, "criChildLOAStopTo" timestamp DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT NULL, "criChildEthnicityID" double precision DEFAULT NULL,
+    "criChildRaceID" double precision DEFAULT NULL, "criSchoolID" double precision DEFAULT NULL, "criSchoolTrackID" double precision DEFAULT NULL,
+    "criProviderID" double precision DEFAULT NULL, "criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL,
+    "criClassroomID" double precision DEFAULT NULL, "criUseMainAddress" double precision DEFAULT NULL, "criExport" double precision DEFAULT NULL,
+    "criSSAMonthlyChildCareID" double precision DEFAULT NULL, "criSSAMonthlyChildCareStatusID" double precision DEFAULT NULL,
+    "criSSAMonthlyChildCareStatusFrom" timestamp DEFAULT NULL, "criSSAMonthlyChildCareStatusTo" timestamp DEFAULT NULL,
+    "criSSAMonthlyChildCareTermShow" double precision DEFAULT NULL, "criSSAMonthlyChildCareTermFrom" timestamp DEFAULT NULL,
+    "criSSAMonthlyChildCareTermTo" timestamp DEFAULT NULL, "criSortBy" boolean DEFAULT NULL, "criReportFormat" double precision DEFAULT NULL)
+RETURNS TABLE ("AgencyHeader" text, "FamilyID" integer, "CAREID" integer, "PrimaryLastName" text, "PrimaryFirstName" text, "FamilyAddress1" text,
+               "SingleParent" boolean, "FamilyLanguage" text, "FamilyTermDate" timestamp, "FamilyMonthlyIncome" numeric, "FamilySize" smallint, "FTFee" numeric,
+               "PTFee" numeric, "FamilyTerminationReason" text, "NeedStatus" text, "HomePhone" text, "CasestartDate" timestamp, "CasetermDate" timestamp,
+               "Childage" integer, "ChildTerminationReason" text, "ChildFirstName" text, "ChildEthnicity" text, "Race" text, "BirthDate" timestamp,
+               "ChildTermDate" timestamp, "Program" text, "ProviderName" text, "ProviderID" integer, "ProviderType" text, "careperiodstart" timestamp,
+               "careperiodend" timestamp, "MaxWeeklyHours" numeric, "carehoursregular" numeric, "carehoursvacation" numeric, "ProviderAddress1" text,
+               "ChildGender" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "FamilyCity" text, "FamilyState" text,
+               "FamilyZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptSSAMonthlyChildCare"("criDivisionID", "criFamilyID", "criSpecialistID", "criFamilyStatusID", "criFamilyStatusFrom", "criFamilyStatusTo", "criEthnicityID", "criNativeLanguageID", "criSpanish", "criSingleParent", "criNeedStatusID", "criNeedStatusStartDate", "criNeedStatusStopDate", "criEligibilityID", "criTANF", "criZipCodeFrom", "criZipCodeTo", "criCashAidTermDateFrom", "criCashAidTermDateTo", "criFirstServedFrom", "criFirstServedTo", "criCertStartFrom", "criCertStartTo", "criCertStopFrom", "criCertStopTo", "criFamilyTermShow", "criFamilyTermFrom", "criFamilyTermTo", "criIneligibilityDateFrom", "criIneligibilityDateTo", "criIncomeTotalFrom", "criIncomeTotalTo", "criRankFrom", "criRankTo", "criSizeFrom", "criSizeTo", "criPercentileFrom", "criPercentileTo", "criCurrentFeeEffectiveDateFrom", "criCurrentFeeEffectiveDateTo", "criChildID", "criProgramID"::text, "criProgramGroupID", "criSpecialNeeds", "criExceptionalNeeds", "criSeverelyHandicapped", "criChildStatusID", "criChildStatusFrom", "criChildStatusTo", "criProtectiveServices", "criAgencyOwnedCenter", "criChildAgeFrom", "criChildAgeTo", "criChildTermShow", "criChildTermFrom", "criChildTermTo", "criChildLOAStartFrom", "criChildLOAStartTo", "criChildLOAStopFrom", "criChildLOAStopTo", "criProviderTypeID", "criChildEthnicityID", "criChildRaceID", "criSchoolID", "criSchoolTrackID", "criProviderID", "criScheduleDateFrom", "criScheduleDateTo", "criClassroomID", "criUseMainAddress", "criExport", "criSSAMonthlyChildCareID", "criSSAMonthlyChildCareStatusID", "criSSAMonthlyChildCareStatusFrom", "criSSAMonthlyChildCareStatusTo", "criSSAMonthlyChildCareTermShow", "criSSAMonthlyChildCareTermFrom", "criSSAMonthlyChildCareTermTo", "criSortBy", "criReportFormat")
+$$;

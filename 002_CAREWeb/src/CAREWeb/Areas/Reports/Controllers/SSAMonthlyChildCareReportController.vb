@@ -478,6 +478,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Parameters = SSAMonthlyChildCareSearchCriteria.ToArray
             AdditionalParameters = ChildSearchCriteria.ToArray
 
+            Report = New SSAMonthlyChildCareReport
             StoredProcedureName = "srptSSAMonthlyChildCare"
 
             CriteriaData = form
