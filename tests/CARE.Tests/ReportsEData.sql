@@ -5,7 +5,7 @@
 -- date of its payment, a family (red-flag), child and provider status, two
 -- requests for documentation (one of a letter template), a classroom teacher, family and provider reminders of the
 -- specialist, a payment moved to a new program by a program transfer,
--- and a garnishment withheld from a payment not yet exported.
+-- a garnishment withheld from a payment not yet exported, the family's case number and two imported stage 1 rows.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -27,7 +27,7 @@ BEGIN
         ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
         ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
         ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
-        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderGarnishment', 'ProviderGarnishmentID'], ['tblCheck', 'CheckID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderGarnishment', 'ProviderGarnishmentID'], ['tblCheck', 'CheckID'], ['tblStage1Invoicing', 'Stage1InvoicingID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -114,4 +114,9 @@ BEGIN
         "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
     SELECT '2026-06-05', 4, 7004, fam, kid, "ProgramID", sch, prov, ct, '2026-05-01', '2026-05-31', pt, 0, 0, -20.25, 1, -20.25, false, 1, false, false,
         false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
+    UPDATE "tblFamily" SET "CaseNumber" = 'C__T__' WHERE "FamilyID" = fam;
+    INSERT INTO "tblStage1Invoicing" ("CaseNumber", "PID", "ParticipantLastName", "ParticipantFirstName", "ChildLastName", "ChildFirstName", "StartDate",
+        "StopDate", "ServiceMonthYear", "OADescription", "Amount", "ImportDate")
+    VALUES ('C__T__', 'P1__T__', 'Other__T__', 'Pat', 'Kid__T__', 'Kim', '2026-01-01', '2026-06-30', '02/2026', 'OA __T__', 300, now()),
+           ('X__T__', 'P2__T__', 'Lone__T__', 'Lee', 'Solo__T__', 'Sue', '2026-02-01', '2026-02-28', '02/2026', NULL, 200, now());
 END $$;

@@ -112,6 +112,10 @@ Public Class ReportsETests
     <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|2345.6700|Provider {T}|Program {T}")>
     <InlineData("RosterReport/ExportReport", "ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1", "Provider {T}|Kid{T}, Kim")>
     <InlineData("StatusNoteReport/ExportDisplayReport", "ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026", "Pat Fam{T}|Moving {T}")>
+    <InlineData("Stage1InvoicingReport/DisplayAuthorizationErrorsReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Kid{T}, Kim|Other{T}, Pat|P1{T}")>
+    <InlineData("Stage1InvoicingReport/DisplayNameDiscrepanciesReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Other{T}, Pat|Name differs|C{T}")>
+    <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityOAReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "OA {T}|C{T}|Other{T}|P1{T}")>
+    <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityDPPReport", "DivisionID=0&StartDate=2/1/2026&StopDate=2/28/2026", "X{T}|Lone{T}|P2{T}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -124,7 +128,7 @@ Public Class ReportsETests
                           "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
                           "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1",
-                          "SSAMonthlyChildCareReport"}
+                          "SSAMonthlyChildCareReport", "Stage1InvoicingReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -214,6 +218,14 @@ Public Class ReportsETests
             Assert.Contains("School " & T, cells)
             Assert.Contains("District " & T, cells)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub J232_MasterListComparesCareWithTheImport()
+        ' The county's row has other dates than the schedule (which has no stop), and its second row matches no CARE child.
+        Dim csv = Report("/Reports/Stage1InvoicingReport/DisplayMasterListReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&isExcelExport=1")
+        Assert.Contains(Fill(",C{T},P1{T},""Kid{T}, Kim"",1/1/2026,6/30/2026,Dates differ"), csv)
+        Assert.Contains(Fill("""Solo{T}, Sue"",2/1/2026,2/28/2026,Not in CARE"), csv)
     End Sub
 
     <Fact>

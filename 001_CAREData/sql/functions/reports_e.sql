@@ -1631,3 +1631,86 @@ RETURNS TABLE ("AgencyHeader" text, "FamilyID" integer, "CAREID" integer, "Prima
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptSSAMonthlyChildCare"("criDivisionID", "criFamilyID", "criSpecialistID", "criFamilyStatusID", "criFamilyStatusFrom", "criFamilyStatusTo", "criEthnicityID", "criNativeLanguageID", "criSpanish", "criSingleParent", "criNeedStatusID", "criNeedStatusStartDate", "criNeedStatusStopDate", "criEligibilityID", "criTANF", "criZipCodeFrom", "criZipCodeTo", "criCashAidTermDateFrom", "criCashAidTermDateTo", "criFirstServedFrom", "criFirstServedTo", "criCertStartFrom", "criCertStartTo", "criCertStopFrom", "criCertStopTo", "criFamilyTermShow", "criFamilyTermFrom", "criFamilyTermTo", "criIneligibilityDateFrom", "criIneligibilityDateTo", "criIncomeTotalFrom", "criIncomeTotalTo", "criRankFrom", "criRankTo", "criSizeFrom", "criSizeTo", "criPercentileFrom", "criPercentileTo", "criCurrentFeeEffectiveDateFrom", "criCurrentFeeEffectiveDateTo", "criChildID", "criProgramID"::text, "criProgramGroupID", "criSpecialNeeds", "criExceptionalNeeds", "criSeverelyHandicapped", "criChildStatusID", "criChildStatusFrom", "criChildStatusTo", "criProtectiveServices", "criAgencyOwnedCenter", "criChildAgeFrom", "criChildAgeTo", "criChildTermShow", "criChildTermFrom", "criChildTermTo", "criChildLOAStartFrom", "criChildLOAStartTo", "criChildLOAStopFrom", "criChildLOAStopTo", "criProviderTypeID", "criChildEthnicityID", "criChildRaceID", "criSchoolID", "criSchoolTrackID", "criProviderID", "criScheduleDateFrom", "criScheduleDateTo", "criClassroomID", "criUseMainAddress", "criExport", "criSSAMonthlyChildCareID", "criSSAMonthlyChildCareStatusID", "criSSAMonthlyChildCareStatusFrom", "criSSAMonthlyChildCareStatusTo", "criSSAMonthlyChildCareTermShow", "criSSAMonthlyChildCareTermFrom", "criSSAMonthlyChildCareTermTo", "criSortBy", "criReportFormat")
 $$;
+
+-- J232: the stage 1 invoicing comparison: each child of a division scheduled in the dates (CARE) beside the imported
+-- county (LRS) row of the same case number and child name, and the imported rows of the dates that match no CARE child.
+-- ExceptionType: 'Matched', 'Dates differ', 'Not in LRS' or 'Not in CARE'.
+CREATE OR REPLACE FUNCTION "srptStage1Invoicing_MasterList"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryParentName" text, "CaseNumber" text, "PID" text, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp,
+               "ParticipantName" text, "LRSCaseNumber" text, "LRSPID" text, "LRSChildName" text, "LRSStartDate" timestamp, "LRSStopDate" timestamp,
+               "ExceptionType" text)
+LANGUAGE sql STABLE AS $$
+    WITH care AS (
+        SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName" AS parent, f."CaseNumber", c."CaseNumber" AS pid,
+               c."LastName" || ', ' || c."FirstName" AS child, upper(c."LastName") AS cl, upper(c."FirstName") AS cf, s."StartDate", s."StopDate"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate")),
+    lrs AS (
+        SELECT i.*, i."ParticipantLastName" || ', ' || i."ParticipantFirstName" AS participant, i."ChildLastName" || ', ' || i."ChildFirstName" AS child
+        FROM "tblStage1Invoicing" i
+        WHERE ("criStopDate" IS NULL OR i."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(i."StopDate", "criStartDate") >= "criStartDate"))
+    SELECT care."FamilyID", care.parent, care."CaseNumber", care.pid, care.child, care."StartDate", care."StopDate", lrs.participant, lrs."CaseNumber",
+           lrs."PID", lrs.child, lrs."StartDate", lrs."StopDate",
+           CASE WHEN care."FamilyID" IS NULL THEN 'Not in CARE' WHEN lrs."CaseNumber" IS NULL THEN 'Not in LRS'
+                WHEN care."StartDate" IS DISTINCT FROM lrs."StartDate" OR care."StopDate" IS DISTINCT FROM lrs."StopDate" THEN 'Dates differ' ELSE 'Matched' END
+    FROM care FULL JOIN lrs ON lrs."CaseNumber" = care."CaseNumber" AND upper(lrs."ChildLastName") = care.cl AND upper(lrs."ChildFirstName") = care.cf
+    ORDER BY coalesce(care."CaseNumber", lrs."CaseNumber"), coalesce(care.child, lrs.child)
+$$;
+
+-- J232: the authorization errors: the comparison's lines that do not match.
+CREATE OR REPLACE FUNCTION "srptStage1Invoicing_ScheduleExceptions"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "PrimaryParentName" text, "CaseNumber" text, "PID" text, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp,
+               "ParticipantName" text, "LRSCaseNumber" text, "LRSPID" text, "LRSChildName" text, "LRSStartDate" timestamp, "LRSStopDate" timestamp,
+               "ExceptionType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptStage1Invoicing_MasterList"("criDivisionID", "criStartDate", "criStopDate") m WHERE m."ExceptionType" <> 'Matched'
+$$;
+
+-- J232: the name discrepancies: CARE families whose case number is in the import under another participant name.
+CREATE OR REPLACE FUNCTION "srptStage1Invoicing_CaseExceptions"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("CARESpecialistName" text, "FamilyID" integer, "PrimaryParentName" text, "CaseNumber" text, "PID" text, "ParticipantName" text,
+               "LRSCaseNumber" text, "LRSPID" text, "ExceptionType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT sp."FirstName" || ' ' || sp."LastName", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."CaseNumber", NULL::text,
+           i."ParticipantLastName" || ', ' || i."ParticipantFirstName", i."CaseNumber", i."PID", 'Name differs'
+    FROM "tblFamily" f
+    JOIN "tblStage1Invoicing" i ON i."CaseNumber" = f."CaseNumber"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+      AND ("criStopDate" IS NULL OR i."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(i."StopDate", "criStartDate") >= "criStartDate")
+      AND (upper(i."ParticipantLastName") IS DISTINCT FROM upper(f."PrimaryLastName") OR upper(i."ParticipantFirstName") IS DISTINCT FROM upper(f."PrimaryFirstName"))
+    ORDER BY 4, 3
+$$;
+
+-- J232: the monthly activity of the imported rows with an OA description whose service falls in the dates.
+CREATE OR REPLACE FUNCTION "srptStage1Invoicing_OA"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("LRSOrGEARS" text, "OADescription" text, "CaseNumber" text, "ParticipantLastName" text, "ParticipantFirstName" text, "PID" text,
+               "ServiceMonthYear" text, "Amount" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT 'LRS', i."OADescription", i."CaseNumber", i."ParticipantLastName", i."ParticipantFirstName", i."PID", i."ServiceMonthYear", i."Amount"
+    FROM "tblStage1Invoicing" i
+    WHERE coalesce(i."OADescription", '') <> ''
+      AND ("criStopDate" IS NULL OR i."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(i."StopDate", "criStartDate") >= "criStartDate")
+      AND (coalesce("criDivisionID", 0) = 0 OR NOT EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."CaseNumber" = i."CaseNumber")
+           OR EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."CaseNumber" = i."CaseNumber" AND f."DivisionID" = "criDivisionID"))
+    ORDER BY i."OADescription", i."CaseNumber", i."ServiceMonthYear"
+$$;
+
+-- J232: the monthly activity of the direct-pay (DPP) rows: the imported rows without an OA description.
+CREATE OR REPLACE FUNCTION "srptStage1Invoicing_DPP"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("LRSOrGEARS" text, "CaseNumber" text, "ParticipantLastName" text, "ParticipantFirstName" text, "PID" text, "ServiceMonthYear" text,
+               "Amount" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT 'LRS', i."CaseNumber", i."ParticipantLastName", i."ParticipantFirstName", i."PID", i."ServiceMonthYear", i."Amount"
+    FROM "tblStage1Invoicing" i
+    WHERE coalesce(i."OADescription", '') = ''
+      AND ("criStopDate" IS NULL OR i."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(i."StopDate", "criStartDate") >= "criStartDate")
+      AND (coalesce("criDivisionID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."CaseNumber" = i."CaseNumber" AND f."DivisionID" = "criDivisionID"))
+    ORDER BY i."CaseNumber", i."ServiceMonthYear"
+$$;
