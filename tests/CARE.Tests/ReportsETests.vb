@@ -116,6 +116,7 @@ Public Class ReportsETests
     <InlineData("Stage1InvoicingReport/DisplayNameDiscrepanciesReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Other{T}, Pat|Name differs|C{T}")>
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityOAReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "OA {T}|C{T}|Other{T}|P1{T}")>
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityDPPReport", "DivisionID=0&StartDate=2/1/2026&StopDate=2/28/2026", "X{T}|Lone{T}|P2{T}")>
+    <InlineData("SubsidizedProviderReport/DisplayReport", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1", "Provider {T}|032026|P{T}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -128,7 +129,8 @@ Public Class ReportsETests
                           "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
                           "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1",
-                          "SSAMonthlyChildCareReport", "Stage1InvoicingReport"}
+                          "SSAMonthlyChildCareReport", "Stage1InvoicingReport",
+                          "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -226,6 +228,14 @@ Public Class ReportsETests
         Dim csv = Report("/Reports/Stage1InvoicingReport/DisplayMasterListReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&isExcelExport=1")
         Assert.Contains(Fill(",C{T},P1{T},""Kid{T}, Kim"",1/1/2026,6/30/2026,Dates differ"), csv)
         Assert.Contains(Fill("""Solo{T}, Sue"",2/1/2026,2/28/2026,Not in CARE"), csv)
+    End Sub
+
+    <Fact>
+    Public Sub J234_SubsidizedProviderExportAndItsHeader()
+        Assert.Contains("value=""V" & T & """", Report("/Reports/SubsidizedProviderReport/SaveHeader/1", "DivisionID=1&VendorNumber=V{T}"))
+        Dim text = Report("/Reports/SubsidizedProviderReport/Export", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1&Export=1")
+        Assert.Contains(Fill("{Prov}" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "PROVIDER {T}").ToUpper(), text)
+        Assert.Contains(Fill(vbTab & "032026" & vbTab & "P{T}" & vbTab).ToUpper(), text)
     End Sub
 
     <Fact>

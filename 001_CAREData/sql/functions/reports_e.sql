@@ -1714,3 +1714,52 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criDivisionID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."CaseNumber" = i."CaseNumber" AND f."DivisionID" = "criDivisionID"))
     ORDER BY i."CaseNumber", i."ServiceMonthYear"
 $$;
+
+-- J234: the subsidized providers (AB378): the providers paid (current or archived ledger, by voucher date) in the dates for
+-- the programs, of the provider types (comma-separated IDs, none = all), license-exempt only when licensed providers are
+-- left out, with their licenses, counties, the contract types (program codes) paid and the month; the mailing address
+-- is left blank when asked and the director (contact) named instead of the provider when asked.
+CREATE OR REPLACE FUNCTION "srptAB378"("criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criVoucherDateFrom" timestamp DEFAULT NULL, "criVoucherDateTo" timestamp DEFAULT NULL,
+    "criProviderTypeID" text DEFAULT NULL, "criDataSource" double precision DEFAULT 1, "criExport" double precision DEFAULT NULL,
+    "criExcludeProviders" text DEFAULT NULL, "criExcludeMailingAddress" text DEFAULT NULL, "criDisplayDirectorName" text DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "LicenseNoFCC" text, "LicenseNoSchoolAge" text, "LicenseNoPreSchool" text, "LicenseNoInfant" text, "Phone" text,
+               "County" text, "ProviderName" text, "Email" text, "CellPhone" text, "HomeFIPSCode" text, "SubsidyStartDate" timestamp,
+               "SubsidyEndDate" timestamp, "ReportMonthYear" text, "CombContractCode" text, "MailingFIPSCode" text, "CCTR" boolean, "CMIG" boolean,
+               "CMAP" boolean, "CSPP" boolean, "CFCC" boolean, "CAPP" boolean, "C1AP" boolean, "C2AP" boolean, "C3AP" boolean, "LicenseExempt" boolean,
+               "HomeLanguage" text, "ZipCode" text, "Address1" text, "Address2" text, "City" text, "State" text, "MailZipCode" text, "MailAddress1" text,
+               "MailAddress2" text, "MailCity" text, "MailState" text)
+LANGUAGE sql STABLE AS $$
+    WITH paid AS (
+        SELECT a."ProviderID", array_agg(DISTINCT upper(g."ProgramCode")) AS codes, min(a."StartDate") AS first, max(a."StopDate") AS last
+        FROM "vppAPLedger" a
+        JOIN "tblProgram" g ON g."ProgramID" = a."ProgramID"
+        LEFT JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+        WHERE a."DataSource" = CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END AND NOT a."Void"
+          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" x WHERE x."ProgramID" = a."ProgramID" AND x."ProgramGroupID" = "criProgramGroupID"))
+          AND ("criVoucherDateFrom" IS NULL OR a."LedgerDate" >= "criVoucherDateFrom") AND ("criVoucherDateTo" IS NULL OR a."LedgerDate" < "criVoucherDateTo" + interval '1 day')
+        GROUP BY a."ProviderID")
+    SELECT p."ProviderID", p."LicenseNoFCC", p."LicenseNoSchool", p."LicenseNoPreSchool", p."LicenseNoInfant", p."Phone", hc."FIPSCounty",
+           CASE WHEN lower(coalesce("criDisplayDirectorName", '')) IN ('true', '1', 'on') THEN coalesce(p."Contact", p."ProviderName") ELSE p."ProviderName" END,
+           p."Email", p."CellPhone", hc."FIPSCountyCode", coalesce(p."SubsidyStartDate", paid.first), coalesce(p."SubsidyStopDate", paid.last),
+           to_char(coalesce("criVoucherDateFrom", current_date), 'MMYYYY'), array_to_string(paid.codes, ''), mc."FIPSCountyCode",
+           'CCTR' = ANY (paid.codes), 'CMIG' = ANY (paid.codes), 'CMAP' = ANY (paid.codes), 'CSPP' = ANY (paid.codes), 'CFCC' = ANY (paid.codes),
+           'CAPP' = ANY (paid.codes), 'C1AP' = ANY (paid.codes), 'C2AP' = ANY (paid.codes), 'C3AP' = ANY (paid.codes), coalesce(pt."ProviderTypeExempt", false),
+           nl."NativeLanguage", p."ZipCode", p."Address1", p."Address2", p."City", p."State",
+           CASE WHEN lower(coalesce("criExcludeMailingAddress", '')) IN ('true', '1', 'on') THEN NULL ELSE p."MailZipCode" END,
+           CASE WHEN lower(coalesce("criExcludeMailingAddress", '')) IN ('true', '1', 'on') THEN NULL ELSE p."MailAddress1" END,
+           CASE WHEN lower(coalesce("criExcludeMailingAddress", '')) IN ('true', '1', 'on') THEN NULL ELSE p."MailAddress2" END,
+           CASE WHEN lower(coalesce("criExcludeMailingAddress", '')) IN ('true', '1', 'on') THEN NULL ELSE p."MailCity" END,
+           CASE WHEN lower(coalesce("criExcludeMailingAddress", '')) IN ('true', '1', 'on') THEN NULL ELSE p."MailState" END
+    FROM paid
+    JOIN "tblProvider" p ON p."ProviderID" = paid."ProviderID"
+    LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tsysFIPSCounty" hc ON hc."FIPSCountyID" = p."FIPSCountyID"
+    LEFT JOIN "tsysFIPSCounty" mc ON mc."FIPSCountyID" = p."MailFIPSCountyID"
+    LEFT JOIN "tlkpNativeLanguage" nl ON nl."NativeLanguageID" = p."NativeLanguageID"
+    WHERE (coalesce("criProviderTypeID", '') = '' OR p."ProviderTypeID"::text = ANY (string_to_array(replace("criProviderTypeID", ' ', ''), ',')))
+      AND NOT (lower(coalesce("criExcludeProviders", '')) IN ('true', '1', 'on') AND NOT coalesce(pt."ProviderTypeExempt", false))
+    ORDER BY p."ProviderName"
+$$;

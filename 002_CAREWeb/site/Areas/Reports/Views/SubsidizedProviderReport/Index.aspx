@@ -1,0 +1,9 @@
+<%@ Page Title="Subsidized Provider (AB378)" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
+<asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
+    <h2>Subsidized Provider (AB378)</h2>
+    <% For Each action In {"DisplayReport", "Export"} %>
+    <h3><%= action %></h3>
+    <% Html.RenderPartial("ReportCriteria", action & " DivisionID ProgramGroupID ProgramID VoucherDateFrom VoucherDateTo ProviderTypeIDs DataSource=1:Current|2:Archive ExcludeLicensedProvider? ExcludeMailingAddress? DisplayDirectorName? " &
+                              If(action = "Export", "Export~1", "ShowCriteria? isExcelExport*1:Excel_landscape|2:Excel_portrait")) %>
+    <% Next %>
+</asp:Content>
