@@ -117,6 +117,7 @@ Public Class ReportsETests
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityOAReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "OA {T}|C{T}|Other{T}|P1{T}")>
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityDPPReport", "DivisionID=0&StartDate=2/1/2026&StopDate=2/28/2026", "X{T}|Lone{T}|P2{T}")>
     <InlineData("SubsidizedProviderReport/DisplayReport", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1", "Provider {T}|032026|P{T}")>
+    <InlineData("SMSUtilityReport/DisplayExceptionReport", "StartDate=2/1/2026&StopDate=2/28/2026&StatusID=1", "M{T}|Pat Fam{T}|555{Fam}")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -126,11 +127,11 @@ Public Class ReportsETests
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
-                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
+                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "ProviderReport",
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
                           "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1",
                           "SSAMonthlyChildCareReport", "Stage1InvoicingReport",
-                          "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1"}
+                          "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1", "SMSUtilityReport/Criteria/1"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub

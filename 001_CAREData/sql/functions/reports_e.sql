@@ -1731,7 +1731,8 @@ RETURNS TABLE ("ProviderID" integer, "LicenseNoFCC" text, "LicenseNoSchoolAge" t
                "MailAddress2" text, "MailCity" text, "MailState" text)
 LANGUAGE sql STABLE AS $$
     WITH paid AS (
-        SELECT a."ProviderID", array_agg(DISTINCT upper(g."ProgramCode")) AS codes, min(a."StartDate") AS first, max(a."StopDate") AS last
+        SELECT a."ProviderID", array_agg(DISTINCT upper(g."ProgramCode")) AS codes, string_agg(DISTINCT g."ProgramCode", '') AS comb,
+               min(a."StartDate") AS first, max(a."StopDate") AS last
         FROM "vppAPLedger" a
         JOIN "tblProgram" g ON g."ProgramID" = a."ProgramID"
         LEFT JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
@@ -1744,7 +1745,7 @@ LANGUAGE sql STABLE AS $$
     SELECT p."ProviderID", p."LicenseNoFCC", p."LicenseNoSchool", p."LicenseNoPreSchool", p."LicenseNoInfant", p."Phone", hc."FIPSCounty",
            CASE WHEN lower(coalesce("criDisplayDirectorName", '')) IN ('true', '1', 'on') THEN coalesce(p."Contact", p."ProviderName") ELSE p."ProviderName" END,
            p."Email", p."CellPhone", hc."FIPSCountyCode", coalesce(p."SubsidyStartDate", paid.first), coalesce(p."SubsidyStopDate", paid.last),
-           to_char(coalesce("criVoucherDateFrom", current_date), 'MMYYYY'), array_to_string(paid.codes, ''), mc."FIPSCountyCode",
+           to_char(coalesce("criVoucherDateFrom", current_date), 'MMYYYY'), paid.comb, mc."FIPSCountyCode",
            'CCTR' = ANY (paid.codes), 'CMIG' = ANY (paid.codes), 'CMAP' = ANY (paid.codes), 'CSPP' = ANY (paid.codes), 'CFCC' = ANY (paid.codes),
            'CAPP' = ANY (paid.codes), 'C1AP' = ANY (paid.codes), 'C2AP' = ANY (paid.codes), 'C3AP' = ANY (paid.codes), coalesce(pt."ProviderTypeExempt", false),
            nl."NativeLanguage", p."ZipCode", p."Address1", p."Address2", p."City", p."State",

@@ -16,6 +16,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
       MyBase.OnActionExecuting(filterContext)
 
       Me.ObjectName = "Stage1InvoicingForm"
+      SetSecurityInformation()
 
       ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
