@@ -5120,9 +5120,11 @@ CREATE FUNCTION "IdentityPastKey"() RETURNS trigger LANGUAGE plpgsql AS $$
 DECLARE
     seq text := pg_get_serial_sequence(quote_ident(TG_TABLE_NAME), TG_ARGV[0]);
     k bigint;
+    last bigint;
 BEGIN
     EXECUTE format('SELECT ($1).%I', TG_ARGV[0]) INTO k USING NEW;
-    IF k IS NOT NULL THEN PERFORM setval(seq, greatest(k, nextval(seq))); END IF;
+    EXECUTE format('SELECT CASE WHEN is_called THEN last_value ELSE last_value - 1 END FROM %s', seq) INTO last;
+    IF k > last THEN PERFORM setval(seq, k); END IF;
     RETURN NULL;
 END
 $$;
