@@ -418,4 +418,67 @@ Public Class FamilyScreenTests
         Site.Post(screen & "Delete/" & referral(0) & "?parentId=" & noa)
         Assert.DoesNotContain("Rainy Care", Site.GetPage(screen & "ListContent?parentId=" & noa))
     End Sub
+
+    ''' <summary>A family document uploaded with its file (multipart, as the Add form sends it): listed with its category,
+    ''' its file served back, its description changed with the file kept, and deleted.</summary>
+    <Fact>
+    Public Sub DocumentIsUploadedServedChangedAndDeleted()
+        Dim id = AddFamily("Doc" & TestData.UniqueText())
+        Dim category = CInt(Sql("INSERT INTO ""tlkpDocumentCategory"" (""DocumentCategory"", ""DocumentCategoryCode"") VALUES ('Pay stubs', 'PS') RETURNING ""DocumentCategoryID"""))
+        Assert.Contains("name=""FileUpload1""", Site.GetPage("/CaseManagement/FamilyLaserficheDocument/Add?familyID=" & id))
+        Dim text = "stub " & TestData.UniqueText()
+        Dim fields = {"Date", "03/01/2026", "Description", "March stub", "DocumentCategoryID", category.ToString()}
+        Dim listed = PostFile("/CaseManagement/FamilyLaserficheDocument/Create?familyID=" & id, "FileUpload1", text, fields)
+        Assert.Contains("<td>March stub</td>", listed)
+        Assert.Contains("<td>Pay stubs</td>", listed)
+        Dim document = Regex.Match(listed, "familyDocumentID=(\d+)").Groups(1).Value
+        Assert.Equal(text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
+
+        fields(3) = "April stub"
+        Assert.Contains("<td>April stub</td>", PostFile("/CaseManagement/FamilyLaserficheDocument/Update?familyID=" & id & "&familyDocumentID=" & document, "FileUpload2", Nothing, fields))
+        Assert.Equal(text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
+        Site.Post("/CaseManagement/FamilyLaserficheDocument/Delete?familyID=" & id & "&familyDocumentID=" & document)
+        Assert.DoesNotContain("April stub", Site.GetPage("/CaseManagement/Family/Documents/" & id))
+    End Sub
+
+    ''' <summary>The E-List import: a tab-separated file of a family (F), its income (I), eligibility (E) and need (N) lines
+    ''' makes the family in the chosen division, with its codes turned into the lookups' rows.</summary>
+    <Fact>
+    Public Sub EListImportAddsTheFamilyWithItsIncomeEligibilityAndNeed()
+        Dim code = TestData.UniqueText().Substring(0, 8)
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING;
+             INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"", ""IncomeSourceCode"") VALUES ('E-List wages', true, true, '" & code & "');
+             INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('E-List eligibility', '" & code & "');
+             INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('E-List need', '" & code & "', false)")
+        Dim lastName = "EL" & TestData.UniqueText()
+        Dim family = {"F", "1", "1 Main St", "Ella", lastName, "", "02/03/1990"}.Concat(Enumerable.Repeat("", 18)).Concat({"False", "False", "True", "", "True", "", "False", "", "", "CASE1"}).Concat(Enumerable.Repeat("", 11))
+        Dim file = String.Join(vbCrLf, {String.Join(vbTab, family), "I" & vbTab & "1" & vbTab & "01/01/2026" & vbTab & "3" & vbTab & "2500" & vbTab & code & vbTab & "2500",
+                                        "E" & vbTab & "1" & vbTab & code, "N" & vbTab & "1" & vbTab & "A" & vbTab & code}) & vbCrLf
+        Dim page = PostFile("/CaseManagement/UpdateImportEListRecord", "FileLocation", file, "DivisionID", "1")
+        Dim id = CInt(Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = '" & lastName & "'"))
+        Assert.Contains("/CaseManagement/Family/Show/" & id & """>Ella " & lastName & "</a>", page)
+        Assert.Equal("CASE1 True 1990-02-03", Sql("SELECT concat_ws(' ', ""CaseNumber"", initcap(""SingleParent""::text), ""PrimaryDOB""::date) FROM ""tblFamily"" WHERE ""FamilyID"" = " & id))
+        Assert.Equal("3 2500.0000 E-List wages", Sql("SELECT concat_ws(' ', h.""Size"", i.""IncomeAmount"", s.""IncomeSource"") FROM ""tblFamilyIncomeFeeHistory"" h JOIN ""tlnkFamilyIncome"" i USING (""IncomeFeeID"") JOIN ""tlkpIncomeSource"" s USING (""IncomeSourceID"") WHERE h.""FamilyID"" = " & id))
+        Assert.Equal("E-List eligibility", Sql("SELECT ""Eligibility"" FROM ""tlnkFamilyEligibility"" JOIN ""tlkpEligibility"" USING (""EligibilityID"") WHERE ""FamilyID"" = " & id))
+        Assert.Equal("E-List need 1", Sql("SELECT ""NeedStatus"" || ' ' || ""FamilyMemberID"" FROM ""tlnkFamilyNeedStatus"" JOIN ""tlkpNeedStatus"" USING (""NeedStatusID"") WHERE ""FamilyID"" = " & id))
+    End Sub
+
+    ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>
+    Private Function PostFile(path As String, fileField As String, content As String, ParamArray fields As String()) As String
+        Dim boundary = "care" & TestData.UniqueText(), body As New Text.StringBuilder
+        For i = 0 To fields.Length - 2 Step 2
+            body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fields(i) & """" & vbCrLf & vbCrLf & fields(i + 1) & vbCrLf)
+        Next
+        body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fileField & """; filename=""" & If(content Is Nothing, "", "stub.txt") & """" & vbCrLf &
+                    "Content-Type: text/plain" & vbCrLf & vbCrLf & content & vbCrLf & "--" & boundary & "--" & vbCrLf)
+        Dim request = CType(Net.WebRequest.Create("http://127.0.0.1:" & SiteFixture.Port & path), Net.HttpWebRequest)
+        request.CookieContainer = Site.Cookies : request.Method = "POST" : request.ContentType = "multipart/form-data; boundary=" & boundary
+        Dim bytes = Text.Encoding.UTF8.GetBytes(body.ToString())
+        Using stream = request.GetRequestStream()
+            stream.Write(bytes, 0, bytes.Length)
+        End Using
+        Using response = request.GetResponse(), reader As New IO.StreamReader(response.GetResponseStream())
+            Return reader.ReadToEnd()
+        End Using
+    End Function
 End Class

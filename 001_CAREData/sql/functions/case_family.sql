@@ -633,3 +633,100 @@ LANGUAGE sql AS $$
         f."TerminationReasonID", f."IntakeIDP1", f."IntakeIDP2", f."UpdateUserID", f."UpdateDate"
     FROM "tblFamily" f WHERE f."FamilyID" = "criFamilyID"
 $$;
+
+-- The E-List import (Home/UpdateImportEListRecord): a county E-List family (its F line) added under the ID the
+-- screen took, each code (relationship, language, gender, ethnicity, FIPS county) turned into its lookup's ID;
+-- the count of rows added.
+CREATE OR REPLACE FUNCTION "CountyCELinsFamily"("paramFamilyID" integer DEFAULT NULL, "paramCaseNumber" text DEFAULT NULL,
+    "paramPrimaryFirstName" text DEFAULT NULL, "paramPrimaryLastName" text DEFAULT NULL, "paramPrimaryRelationshipCode" text DEFAULT NULL,
+    "paramPrimaryDOB" timestamp DEFAULT NULL, "paramPrimarySSN" text DEFAULT NULL, "paramPrimaryNativeLanguageCode" text DEFAULT NULL,
+    "paramPrimaryHomePhone" text DEFAULT NULL, "paramPrimaryWorkPhone" text DEFAULT NULL, "paramSecondaryFirstName" text DEFAULT NULL,
+    "paramSecondaryLastName" text DEFAULT NULL, "paramSecondaryRelationshipCode" text DEFAULT NULL, "paramSecondaryDOB" timestamp DEFAULT NULL,
+    "paramSecondarySSN" text DEFAULT NULL, "paramSecondaryNativeLanguageCode" text DEFAULT NULL, "paramSecondaryHomePhone" text DEFAULT NULL,
+    "paramSecondaryWorkPhone" text DEFAULT NULL, "paramAddress1" text DEFAULT NULL, "paramAddress2" text DEFAULT NULL, "paramCity" text DEFAULT NULL,
+    "paramState" text DEFAULT NULL, "paramZipCode" text DEFAULT NULL, "paramFIPSCountyCode" text DEFAULT NULL, "paramSingleParent" boolean DEFAULT NULL,
+    "paramSSNConsent" boolean DEFAULT NULL, "paramCashAidTerm" boolean DEFAULT NULL, "paramCashAidTermDate" timestamp DEFAULT NULL,
+    "paramDiversion" boolean DEFAULT NULL, "paramDiversionDate" timestamp DEFAULT NULL, "paramCPS" boolean DEFAULT NULL, "paramCPSDate" timestamp DEFAULT NULL,
+    "paramPrimaryWorkExtension" text DEFAULT NULL, "paramSecondaryWorkExtension" text DEFAULT NULL, "paramDivisionID" integer DEFAULT NULL,
+    "paramPrimaryEmail" text DEFAULT NULL, "paramSecondaryEmail" text DEFAULT NULL, "paramPrimaryGenderCode" text DEFAULT NULL,
+    "paramSecondaryGenderCode" text DEFAULT NULL, "paramPrimaryEthnicityCode" text DEFAULT NULL, "paramSecondaryEthnicityCode" text DEFAULT NULL,
+    "paramMailAddress1" text DEFAULT NULL, "paramMailAddress2" text DEFAULT NULL, "paramMailCity" text DEFAULT NULL, "paramMailState" text DEFAULT NULL,
+    "paramMailZipCode" text DEFAULT NULL, "paramUserID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    WITH added AS (
+        INSERT INTO "tblFamily" ("FamilyID", "CaseNumber", "PrimaryFirstName", "PrimaryLastName", "PrimaryRelationshipID", "PrimaryDOB", "PrimarySSN",
+            "PrimaryNativeLanguageID", "PrimaryHomePhone", "PrimaryWorkPhone", "SecondaryFirstName", "SecondaryLastName", "SecondaryRelationshipID",
+            "SecondaryDOB", "SecondarySSN", "SecondaryNativeLanguageID", "SecondaryHomePhone", "SecondaryWorkPhone", "Address1", "Address2", "City",
+            "State", "ZipCode", "FIPSCountyID", "SingleParent", "SSNConsent", "CashAidTermDate", "DiversionP", "DiversionDate",
+            "PrimaryWorkPhoneExtension", "SecondaryWorkPhoneExtension", "DivisionID", "PrimaryEmailAddress", "SecondaryEmailAddress", "PrimaryGenderID",
+            "SecondaryGenderID", "PrimaryEthnicityID", "SecondaryEthnicityID", "MailAddress1", "MailAddress2", "MailCity", "MailState", "MailZipCode",
+            "WaiveFee", "Spanish", "Paperless", "Certified", "OnAid", "NoLongerOnAid", "TwoParent", "SecondaryAddSMS", "PrimaryAddSMS", "EntryUserID", "EntryDate")
+        SELECT "paramFamilyID", "paramCaseNumber", "paramPrimaryFirstName", "paramPrimaryLastName",
+            (SELECT r."RelationshipID" FROM "tlkpRelationship" r WHERE r."RelationshipCode" = "paramPrimaryRelationshipCode" LIMIT 1), "paramPrimaryDOB", "paramPrimarySSN",
+            (SELECT l."NativeLanguageID" FROM "tlkpNativeLanguage" l WHERE l."NativeLanguageCode" = "paramPrimaryNativeLanguageCode" LIMIT 1),
+            "paramPrimaryHomePhone", "paramPrimaryWorkPhone", "paramSecondaryFirstName", "paramSecondaryLastName",
+            (SELECT r."RelationshipID" FROM "tlkpRelationship" r WHERE r."RelationshipCode" = "paramSecondaryRelationshipCode" LIMIT 1), "paramSecondaryDOB", "paramSecondarySSN",
+            (SELECT l."NativeLanguageID" FROM "tlkpNativeLanguage" l WHERE l."NativeLanguageCode" = "paramSecondaryNativeLanguageCode" LIMIT 1),
+            "paramSecondaryHomePhone", "paramSecondaryWorkPhone", "paramAddress1", "paramAddress2", "paramCity", "paramState", "paramZipCode",
+            (SELECT c."FIPSCountyID" FROM "tsysFIPSCounty" c WHERE c."FIPSCountyCode" = "paramFIPSCountyCode" LIMIT 1),
+            coalesce("paramSingleParent", false), coalesce("paramSSNConsent", false), "paramCashAidTermDate", coalesce("paramDiversion", false), "paramDiversionDate",
+            "paramPrimaryWorkExtension", "paramSecondaryWorkExtension", "paramDivisionID", "paramPrimaryEmail", "paramSecondaryEmail",
+            (SELECT g."GenderID" FROM "tlkpGender" g WHERE g."GenderCode" = "paramPrimaryGenderCode" LIMIT 1),
+            (SELECT g."GenderID" FROM "tlkpGender" g WHERE g."GenderCode" = "paramSecondaryGenderCode" LIMIT 1),
+            (SELECT e."EthnicityID" FROM "tlkpEthnicity" e WHERE e."EthnicityCode" = "paramPrimaryEthnicityCode" LIMIT 1),
+            (SELECT e."EthnicityID" FROM "tlkpEthnicity" e WHERE e."EthnicityCode" = "paramSecondaryEthnicityCode" LIMIT 1),
+            "paramMailAddress1", "paramMailAddress2", "paramMailCity", "paramMailState", "paramMailZipCode",
+            false, false, false, false, false, false, false, false, false, "paramUserID", localtimestamp
+        RETURNING 1)
+    SELECT count(*)::integer FROM added
+$$;
+
+-- The E-List income: the family's income record (its I lines' first effective date, size and monthly total), its ID;
+-- then each income line under it by its source's code.
+CREATE OR REPLACE FUNCTION "CountyCELinsFamilyIncomeFeeHistory"("paramFamilyID" integer DEFAULT NULL, "paramEffectiveDate" timestamp DEFAULT NULL,
+    "paramSize" integer DEFAULT NULL, "paramIncomeTotal" numeric DEFAULT NULL)
+RETURNS TABLE ("IncomeFeeID" numeric)
+LANGUAGE sql AS $$
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "Size", "IncomeTotal", "FamilyFeeType", "WaiveFee",
+        "WaiveFoodProgramEligibility", "InitialStateMedian", "EntryDate")
+    VALUES ("paramFamilyID", 0, coalesce("paramEffectiveDate", localtimestamp::date), "paramSize", "paramIncomeTotal", 0, false, false, false, localtimestamp)
+    RETURNING "IncomeFeeID"::numeric
+$$;
+
+CREATE OR REPLACE FUNCTION "CountyCELinsFamilyIncome"("paramIncomeFeeID" integer DEFAULT NULL, "paramIncomeSourceCode" text DEFAULT NULL,
+    "paramIncomeAmount" numeric DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    WITH added AS (
+        INSERT INTO "tlnkFamilyIncome" ("IncomeFeeID", "IncomeSourceID", "IncomeAmount")
+        SELECT "paramIncomeFeeID", s."IncomeSourceID", coalesce("paramIncomeAmount", 0) FROM "tlkpIncomeSource" s
+        WHERE s."IncomeSourceCode" = trim("paramIncomeSourceCode") ORDER BY s."IncomeSourceID" LIMIT 1
+        RETURNING 1)
+    SELECT count(*)::integer FROM added
+$$;
+
+-- The E-List eligibility (E line) and need status (N line: the family member's code, the need's code), by their codes.
+CREATE OR REPLACE FUNCTION "CountyCELinsFamilyEligibility"("paramFamilyID" integer DEFAULT NULL, "paramEligibilityCode" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    WITH added AS (
+        INSERT INTO "tlnkFamilyEligibility" ("FamilyID", "EligibilityID", "StartDate", "EntryDate")
+        SELECT "paramFamilyID", e."EligibilityID", localtimestamp::date, localtimestamp FROM "tlkpEligibility" e
+        WHERE e."EligibilityCode" = trim("paramEligibilityCode") ORDER BY e."EligibilityID" LIMIT 1
+        RETURNING 1)
+    SELECT count(*)::integer FROM added
+$$;
+
+CREATE OR REPLACE FUNCTION "CountyCELinsFamilyNeedStatus"("paramFamilyID" integer DEFAULT NULL, "paramFamilyMemberCode" text DEFAULT NULL,
+    "paramNeedStatusCode" text DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    WITH added AS (
+        INSERT INTO "tlnkFamilyNeedStatus" ("FamilyID", "NeedStatusID", "FamilyMemberID", "StartDate", "EntryDate")
+        SELECT "paramFamilyID", n."NeedStatusID", (SELECT m."FamilyMemberID" FROM "tlkpFamilyMember" m WHERE m."FamilyMemberCode" = trim("paramFamilyMemberCode") LIMIT 1),
+            localtimestamp::date, localtimestamp
+        FROM "tlkpNeedStatus" n WHERE n."NeedStatusCode" = trim("paramNeedStatusCode") ORDER BY n."NeedStatusID" LIMIT 1
+        RETURNING 1)
+    SELECT count(*)::integer FROM added
+$$;

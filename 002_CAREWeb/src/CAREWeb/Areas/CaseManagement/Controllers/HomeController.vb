@@ -1092,11 +1092,13 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
                     strFamilyName.Add(chPrimaryFirstName & " " & chPrimaryLastName)
 
-                    FamilyRepository.CountyCELinsFamily(newFamilyID, chAddress1, chPrimaryFirstName, chPrimaryLastName, chPrimarySSN, chPrimaryDOB, chPrimaryGenderID, chSecondaryRelationshipID, chSecondaryFirstName, chSecondaryLastName,
-                                                        chSecondarySSN, chPrimaryEthnicityID, chPrimaryNativeLanguageID, chSecondaryDOB, chSecondaryGenderID, chAddress2, chCity, chState, chZipCode, chMailAddress1,
-                                                        chMailAddress2, chMailCity, chMailState, chMailZipCode, chWaiveFee, chSpanish, chSingleParent, chTermDate, chSSNConsent, chCashAidTermDate,
-                                                        chTwoParent, chIneligibilityDate, chTermReasonID, chCaseNumber, chDivisionID, chFoodProgramCaseNumber, chKINGAPID, chKINGAP_SubsidyStartDate, chKINGAP_SubsidyEndDate,
-                                                        chKINGAP_PackageAmount, chKINGAP_BalanceAmount, chKINGAP_ExpirationDate, chPledgeLetterDate, chApplicationReceivedDate, chReviewDate, chApprovalDate)
+                    FamilyRepository.CountyCELinsFamily(FamilyID:=newFamilyID, CaseNumber:=chCaseNumber, PrimaryFirstName:=chPrimaryFirstName, PrimaryLastName:=chPrimaryLastName, PrimaryRelationshipCode:=Nothing, PrimaryBirthDate:=chPrimaryDOB,
+                                                        PrimarySSN:=chPrimarySSN, PrimaryNativelanguageCode:=chPrimaryNativeLanguageID, PrimaryHomePhone:=Nothing, PrimaryWorkPhone:=Nothing, SecondaryFirstName:=chSecondaryFirstName, SecondaryLastName:=chSecondaryLastName,
+                                                        SecondaryRelationshipCode:=chSecondaryRelationshipID, SecondaryBirthDate:=chSecondaryDOB, SecondarySSN:=chSecondarySSN, SecondaryNativelanguageCode:=Nothing, SecondaryHomePhone:=Nothing, SecondaryWorkPhone:=Nothing,
+                                                        Address1:=chAddress1, Address2:=chAddress2, City:=chCity, State:=chState, ZipCode:=chZipCode, FIPSCountyCode:=Nothing, SingleParent:=chSingleParent, SSNConsent:=chSSNConsent, CashAidTerm:=False,
+                                                        CashAidTermDate:=chCashAidTermDate, Diversion:=False, DiversionDate:=Nothing, CPS:=False, CPSDate:=Nothing, PrimaryWorkExtension:=Nothing, SecondaryWorkExtension:=Nothing, DivisionID:=chDivisionID,
+                                                        PrimaryEmail:=Nothing, SecondaryEmail:=Nothing, PrimaryGenderCode:=chPrimaryGenderID, SecondaryGenderCode:=chSecondaryGenderID, PrimaryEthnicityCode:=chPrimaryEthnicityID, SecondaryEthnicityCode:=Nothing,
+                                                        MailAddress1:=chMailAddress1, MailAddress2:=chMailAddress2, MailCity:=chMailCity, MailState:=chMailState, MailZipCode:=chMailZipCode)
                 ElseIf csvData(0) = "I" Then
                     Dim chIncomeStartDate As Date = Trim(csvData(2))
                     Dim chIncomeSize As Integer = Trim(csvData(3))
