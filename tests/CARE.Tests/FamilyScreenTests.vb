@@ -463,6 +463,24 @@ Public Class FamilyScreenTests
         Assert.Equal("E-List need 1", Sql("SELECT ""NeedStatus"" || ' ' || ""FamilyMemberID"" FROM ""tlnkFamilyNeedStatus"" JOIN ""tlkpNeedStatus"" USING (""NeedStatusID"") WHERE ""FamilyID"" = " & id))
     End Sub
 
+    ''' <summary>The case notes search lists the notes holding every term of its query; a note copied into a provider's log,
+    ''' and a provider log note copied back into the family's notes.</summary>
+    <Fact>
+    Public Sub CaseNotesAreSearchedAndCopiedToAndFromAProviderLog()
+        Dim id = AddFamily("Note" & TestData.UniqueText())
+        Sql("INSERT INTO ""tlkpFamilyNoteType"" (""FamilyNoteType"", ""FamilyNoteTypeCode"", ""Message"") SELECT 'General', '01', false WHERE NOT EXISTS (SELECT 1 FROM ""tlkpFamilyNoteType"" WHERE ""FamilyNoteTypeCode"" = '01')")
+        Dim note = CInt(Sql("INSERT INTO ""tlnkFamilyNotes"" (""FamilyID"", ""NotesDate"", ""Notes"", ""FamilyNoteTypeID"", ""Viewed"") SELECT " & id & ", '2026-01-02', 'called about pay stubs', ""FamilyNoteTypeID"", false FROM ""tlkpFamilyNoteType"" WHERE ""FamilyNoteTypeCode"" = '01' LIMIT 1 RETURNING ""FamilyNotesID"""))
+        Dim search = "/CaseManagement/FamilyCaseNote/ListContentBySearchQuery?parentId=" & id & "&query="
+        Assert.Contains("called about pay stubs", Site.GetPage(search & "PAY,stubs"))
+        Assert.DoesNotContain("called about pay stubs", Site.GetPage(search & "stubs,visit"))
+
+        Dim provider = CInt(Sql("SELECT ""spGetNextID""('ProviderID')"))
+        Dim copied = Regex.Match(Site.GetPage("/CaseManagement/FamilyCaseNote/CopyToProviderLogNotes?ID=" & note & "&ProviderID=" & provider & "&LogDate=01/05/2026&LogNotes=copied"), """result"":(\d+)").Groups(1).Value
+        Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
+        Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
+        Assert.Contains("from provider", Site.GetPage(search & "provider,"))
+    End Sub
+
     ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>
     Private Function PostFile(path As String, fileField As String, content As String, ParamArray fields As String()) As String
         Dim boundary = "care" & TestData.UniqueText(), body As New Text.StringBuilder

@@ -521,7 +521,6 @@ RETURNS TABLE ("Line" text) LANGUAGE sql STABLE AS $$
     )
     SELECT x.line FROM (SELECT l."FamilyID", l.kind, l.seq, l.concat_ws AS line FROM lines l) x ORDER BY x."FamilyID", x.kind, x.seq
 $$;
-RESET check_function_bodies;
 
 -- ValidateFamilyLockBy8501 (every service need save runs it): whether the need's date named by criCalledField
 -- (ServiceStartDate or ServiceStopDate) is clear of the family's 8501 lock, the latest effective date in
@@ -730,3 +729,40 @@ LANGUAGE sql AS $$
         RETURNING 1)
     SELECT count(*)::integer FROM added
 $$;
+
+-- The family's case notes found by the notes search (FamilyCaseNoteRepository.ListByQuery): criquery is the search
+-- form's comma-separated terms, each of which a note's text must hold (all notes for an empty query), newest first.
+CREATE OR REPLACE FUNCTION "Family_lstNotes"("criFamilyID" integer DEFAULT NULL, "criquery" text DEFAULT NULL)
+RETURNS SETOF "tlnkFamilyNotes"
+LANGUAGE sql STABLE AS $$
+    SELECT n.* FROM "tlnkFamilyNotes" n
+    WHERE n."FamilyID" = "criFamilyID"
+      AND NOT EXISTS (SELECT 1 FROM unnest(string_to_array(coalesce("criquery", ''), ',')) t
+                      WHERE trim(t) <> '' AND coalesce(n."Notes", '') NOT ILIKE '%' || trim(t) || '%')
+    ORDER BY n."NotesDate" DESC, n."FamilyNotesID" DESC
+$$;
+
+-- A family case note copied into a provider's log (FamilyCaseNote/CopyToProviderLogNotes), and a provider log note
+-- into a family's case notes (as the general note type, code 01): the new row's ID.
+CREATE OR REPLACE FUNCTION "FamilyNotes_CopyToProviderLog"("criFamilyNotesID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criLogDate" timestamp DEFAULT NULL, "criLogNotes" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer
+LANGUAGE sql AS $$
+    INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "Viewed", "EntryUserID", "EntryDate")
+    SELECT "spGetNextID"('ProviderLogID'::text), "criProviderID", coalesce("criLogDate", n."NotesDate"), coalesce("criLogNotes", n."Notes"), false, "criUserID", localtimestamp
+    FROM (SELECT NULL) x LEFT JOIN "tlnkFamilyNotes" n ON n."FamilyNotesID" = "criFamilyNotesID"
+    RETURNING "ProviderLogID"
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderLog_CopyToFamilyNotes"("criProviderLogID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criNotesDate" timestamp DEFAULT NULL, "criNotes" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNotesID" integer)
+LANGUAGE sql AS $$
+    INSERT INTO "tlnkFamilyNotes" ("FamilyID", "NotesDate", "Notes", "FamilyNoteTypeID", "Viewed", "ProviderID", "EntryUserID", "EntryDate")
+    SELECT "criFamilyID", coalesce("criNotesDate", l."LogDate", localtimestamp::date), coalesce("criNotes", l."LogNotes"),
+        (SELECT t."FamilyNoteTypeID" FROM "tlkpFamilyNoteType" t ORDER BY t."FamilyNoteTypeCode" = '01' DESC, t."FamilyNoteTypeID" LIMIT 1),
+        false, l."ProviderID", "criUserID", localtimestamp
+    FROM (SELECT NULL) x LEFT JOIN "tlnkProviderLog" l ON l."ProviderLogID" = "criProviderLogID"
+    RETURNING "FamilyNotesID"
+$$;
+RESET check_function_bodies;
