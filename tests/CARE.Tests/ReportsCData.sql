@@ -4,9 +4,10 @@
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, attendance on February 2nd and March 2nd and 3rd and an excused
 -- absence on March 4th, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for size 3 (free under 4000,
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for a household of 13 (free under 4000,
 -- reduced to 4999.99, base above), the family's
--- income (size 3, 4321 of wages from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
+-- income (a household of 13, of its own size so that other tests' rows don't apply, 4321 of wages
+-- from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
 DO $$
 DECLARE
     prov int := (SELECT coalesce(max("ProviderID"), 0) + 1 FROM "tblProvider");
@@ -22,6 +23,8 @@ DECLARE
     att int := (SELECT coalesce(max("AttendanceID"), 0) + 1 FROM "tblAttendance");
     abt int := (SELECT coalesce(max("AbsenceTypeID"), 0) + 1 FROM "tlkpAbsenceType");
     grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
+    fst int := (SELECT coalesce(max("FoodProgramEligibilityStatusID"), 0) FROM "tlkpFoodProgramEligibilityStatus");
+    fpe int := (SELECT coalesce(max("FoodProgramEligibilityID"), 0) FROM "tlkpFoodProgramEligibility");
 BEGIN
     INSERT INTO "tlkpGroup" ("GroupID", "GroupName", "DisplayLicenseExpirationNotice") VALUES (grp, 'Group __T__', false);
     INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
@@ -60,17 +63,17 @@ BEGIN
     INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailDayID", "ScheduleDetailID", "DayID")
     SELECT (SELECT coalesce(max("ScheduleDetailDayID"), 0) FROM "tlnkScheduleDetailDay") + d, (SELECT max("ScheduleDetailID") FROM "tblScheduleDetail"), d + 1
     FROM generate_series(1, 5) d;
-    INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size",
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size", "FoodProgramSize",
         "IncomeTotal", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian")
-    VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), fam, 1, '2026-01-05', '2026-02-01', 3, 4321, 1, false, false, false);
+    VALUES ((SELECT coalesce(max("IncomeFeeID"), 0) + 1 FROM "tblFamilyIncomeFeeHistory"), fam, 1, '2026-01-05', '2026-02-01', 13, 13, 4321, 1, false, false, false);
     INSERT INTO "tlkpIncomeSource" ("IncomeSourceID", "IncomeSource", "IncomeSourceCode", "ApplyToSubsidy", "ApplyToFoodProgram")
     VALUES ((SELECT coalesce(max("IncomeSourceID"), 0) + 1 FROM "tlkpIncomeSource"), 'Wages __T__', 'W', true, true);
     INSERT INTO "tlnkFamilyIncome" ("FamilyIncomeID", "IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberID")
     VALUES ((SELECT coalesce(max("FamilyIncomeID"), 0) + 1 FROM "tlnkFamilyIncome"), (SELECT max("IncomeFeeID") FROM "tblFamilyIncomeFeeHistory"),
         (SELECT max("IncomeSourceID") FROM "tlkpIncomeSource"), 4321, 1);
     INSERT INTO "tsysFamilyFee" ("FamilyFeeID", "FamilySize", "FamilyIncome", "EffectiveDate", "Percentile", "FTFee", "PTFee")
-    SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 3, 4000, '2025-07-01', 0, 12.34, 6.17
-    WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 3 AND "FamilyIncome" = 4000);
+    SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 13, 4000, '2025-07-01', 0, 12.34, 6.17
+    WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 13 AND "FamilyIncome" = 4000);
     INSERT INTO "tblAttendance" ("AttendanceID", "ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "TotalHours", "PaymentTypeID",
         "Breakfast", "Lunch", "Snack", "Dinner")
     VALUES (att, kid, prov, cls, '2026-03-02', 8, pt, false, false, false, false), (att + 1, kid, prov, cls, '2026-03-03', 5, pt, false, false, false, false),
@@ -101,12 +104,12 @@ BEGIN
         3, false, (700000 + ar) || ',' || (700001 + ar), now());
     INSERT INTO "tlkpIntakeTransactionType" ("IntakeTransactionTypeID", "IntakeTransactionType", "IntakeTransactionTypeCode")
     VALUES ((SELECT coalesce(max("IntakeTransactionTypeID"), 0) + 1 FROM "tlkpIntakeTransactionType"), 'Intake __T__', 'I');
-    INSERT INTO "tlkpFoodProgramEligibilityStatus" ("FoodProgramEligibilityStatusID", "FoodProgramEligibilityStatus", "FoodProgramEligibilityStatusCode")
-    SELECT 900 + i, (ARRAY['Free', 'Reduced', 'Base'])[i], (ARRAY['F', 'R', 'B'])[i] FROM generate_series(1, 3) i
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibilityStatus" WHERE "FoodProgramEligibilityStatusID" = 901);
-    INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
-    SELECT 900 + i, '2025-07-01', 3, (ARRAY[0, 4000, 5000])[i], (ARRAY[3999.99, 4999.99, NULL])[i], 900 + i FROM generate_series(1, 3) i
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibility" WHERE "FoodProgramEligibilityID" = 901);
+    IF NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibility" WHERE "FamilySize" = 13) THEN
+        INSERT INTO "tlkpFoodProgramEligibilityStatus" ("FoodProgramEligibilityStatusID", "FoodProgramEligibilityStatus", "FoodProgramEligibilityStatusCode")
+        SELECT fst + i, (ARRAY['Free', 'Reduced', 'Base'])[i], (ARRAY['F', 'R', 'B'])[i] FROM generate_series(1, 3) i;
+        INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
+        SELECT fpe + i, '2025-07-01', 13, (ARRAY[0, 4000, 5000])[i], (ARRAY[3999.99, 4999.99, NULL])[i], fst + i FROM generate_series(1, 3) i;
+    END IF;
     INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
         "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
         "ReqRcpt", "ReqChange", "Checklist")

@@ -95,7 +95,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J177_FoodProgramSnackSheet()
         AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
-                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
+                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Fam" & T & ", Pat")
     End Sub
     <Fact>
     Public Sub J161_NOATemplateListing()
@@ -149,7 +149,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J151_FeeListingAndExport()
         Dim criteria = {"DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "0", "FamilyStatusID", "0"}
-        ' Size 3 and 4321 of income fall on the schedule's row from 4000: 12.34 full time.
+        ' A household of 13 with 4321 of income falls on the schedule's row from 4000: 12.34 full time.
         AssertPdf(Report("/Reports/FamilyFeeListingReport/DisplayReport", criteria.Concat({"ShowScheduleData", "true"}).ToArray()),
                   "Pat Fam" & T, "$4,321.00", "$12.34", "Not billed", "Provider " & T, "P" & T)
         ' Only the billed families: ours has no fee in January.
@@ -187,7 +187,7 @@ Public Class ReportsCTests
         ' The family is on cash aid: categorically free.
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
-        ' Off cash aid, 4321 for three falls in the reduced band.
+        ' Off cash aid, 4321 for a household of 13 falls in the reduced band.
         Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam)
         Assert.Equal(1, Sql("SELECT ""Reduced"" FROM ""srptFoodProgramEligibility""(1, " & Prov & ", 0, '2026-03-01', '2026-03-31', 1, 1, 1)"))
         Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
@@ -236,7 +236,7 @@ Public Class ReportsCTests
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
                   "ZipCode", "95000", "PhoneNumber", "5305551212")
         Assert.Contains("value=""Center " & T & """", Site.GetPage("/Reports/FoodProgramApplicationReport/ModifyHeader/" & division))
-        ' A child row and a parent row with the month's 4321 of wages; size 3 at 4321 is in the reduced band.
+        ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
     End Sub

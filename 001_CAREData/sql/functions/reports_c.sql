@@ -157,29 +157,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 6, date_trunc('month', v."ExportDate"), date_trunc('month', v."TransferDate")
 $$;
 
--- The children scheduled in the provider's classrooms during the week, for the snack sign-in sheet. The semester is
--- Fall from July, else Spring. AgencyOwnedCenter 1 keeps agency-owned centers only.
-CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
-    "criClassroomID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSortChild" integer DEFAULT 0)
-RETURNS TABLE ("ProviderName" text, "ClassroomID" integer, "ClassName" text, "ChildName" text, "ParentName" text,
-               "Semester" text, "SemesterYear" integer, "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp)
-LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT pr."ProviderName", s."ClassroomID", cl."ClassName", c."LastName" || ', ' || c."FirstName",
-           f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
-           CASE WHEN extract(month FROM "criStartDate") >= 7 THEN 'Fall' ELSE 'Spring' END, extract(year FROM "criStartDate")::int,
-           "criStartDate", "criStopDate"
-    FROM "tblSchedule" s
-    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
-    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
-    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
-    WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
-      AND ("criDivisionID" = 0 OR f."DivisionID" = "criDivisionID") AND ("criProviderID" = 0 OR s."ProviderID" = "criProviderID")
-      AND ("criClassroomID" = 0 OR s."ClassroomID" = "criClassroomID") AND ("criAgencyOwnedCenter" <> 1 OR pr."AgencyOwnedCenter")
-    ORDER BY 1, 3, 4
-$$;
-
 -- The NOA templates of the setup screen's list.
 CREATE OR REPLACE FUNCTION "sfrmSetupNOATemplate_lstNOATemplate"()
 RETURNS TABLE ("NOATemplateID" integer, "NOACategory" text, "TemplateType" text, "NOAText" text, "Spanish" text)
