@@ -240,4 +240,10 @@ Public Class ReportsCTests
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
     End Sub
+    <Fact>
+    Public Sub J156_FeeStatementStandardLayout()
+        ' March: February's 150 brought forward, then 150 (billed again) and 75.50: 375.50 due.
+        AssertPdf(Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3",
+                       "FamilyTerminationStatus", "1"), "Pat Fam" & T, "From 3/1/2026 To 3/31/2026", "Fee March " & T, "150.0000", "225.5000", "375.5000")
+    End Sub
 End Class

@@ -1052,8 +1052,9 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- A family's statement: the A/R ledger lines in the period (charges positive, payments and credits negative), each
--- with the running balance after the balance brought forward (PriorCharges: the lines before StartDate); the period's
--- charges (CurrentCharges); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
+-- line's amount as its Balance (the report sums them as it goes), the first with the balance brought forward added
+-- (PriorCharges, on the first line: the lines before StartDate); each line's charge (CurrentCharges, summed by the
+-- report); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
 -- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
 -- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
@@ -1092,8 +1093,9 @@ LANGUAGE sql STABLE AS $$
            a."AgencyName", a."Address1", a."Phone", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
            "criStartDate", "criStopDate", l."ProgramID", l."InvoiceID", l."InvoiceDate", to_char(l.d, 'MM/DD/YYYY'), coalesce(l."Description", t."TransactionType"),
            CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, CASE WHEN l."Total" < 0 THEN -l."Total" ELSE 0 END,
-           f.prior + sum(l."Total") OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID"), f.prior,
-           sum(CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END) OVER (PARTITION BY f."FamilyID"), f."PaymentPlanDate",
+           l."Total" + CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
+           CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
+           CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, f."PaymentPlanDate",
            CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
     FROM fam f
     JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
