@@ -1,8 +1,11 @@
 -- Rows for the report tests of ReportsETests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
--- voided payment, a waived-fee income history, a rate book with a rate to age 4, a regional market rate, a school
+-- voided payment, a waived-fee income history, a rate book with a rate to age 4, regional market rates below the schedule's rate, a school
 -- district with a school, a group with rights on two security objects, the administrator's rights on the family and
--- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, and the export
--- date of its payment.
+-- the provider, a text message sent, a waived delinquent fee, the provider's Trustline dates and result, the export
+-- date of its payment, a family (red-flag), child and provider status, two
+-- requests for documentation (one of a letter template), a classroom teacher, family and provider reminders of the
+-- specialist, a payment moved to a new program by a program transfer,
+-- and a garnishment withheld from a payment not yet exported.
 DO $$
 DECLARE
     fam int := (SELECT "FamilyID" FROM "tblFamily" WHERE "PrimaryLastName" = 'Fam__T__');
@@ -20,7 +23,11 @@ BEGIN
         ['tblRateBookDetail', 'RateBookDetailID'], ['tblRateBookDetailRate', 'RateBookDetailRateID'], ['tlkpRMRDescription', 'RMRDescriptionID'],
         ['tlkpRegionalMarketRate', 'RegionalMarketRateID'], ['tlkpGroup', 'GroupID'], ['tlnkSecurity', 'SecurityID'],
         ['tlnkFamilySecurity', 'FamlySecurityID'], ['tlnkProviderSecurity', 'ProviderSecurityID'],
-        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
+        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tlkpStatus', 'StatusID'], ['tlkpChildStatus', 'ChildStatusID'],
+        ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
+        ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
+        ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
+        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderGarnishment', 'ProviderGarnishmentID'], ['tblCheck', 'CheckID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
         EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
                        '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
     END LOOP;
@@ -33,8 +40,8 @@ BEGIN
         "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
     SELECT '2026-04-02', NULL, 2, 7002, fam, kid, "ProgramID", sch, prov, '2026-03-01', '2026-03-31', pt, rt, ct, 321.09, 1, 321.09,
         false, 1, true, false, false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
-    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "IncomeTotal", "Size", "FamilyFeeType", "WaiveFee",
-        "WaiveFoodProgramEligibility", "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 2345.67, 3, 1, true, false, false);
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "IncomeTotal", "Size", "Rank", "FamilyFeeType", "WaiveFee",
+        "WaiveFoodProgramEligibility", "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 2345.67, 3, 2, 1, true, false, false);
     INSERT INTO "tblRateBook" ("ProviderID", "RateBookName") VALUES (prov, 'Book __T__') RETURNING "RateBookID" INTO rb;
     INSERT INTO "tlkpRateBookDetailDescription" ("RateBookDetailDescription", "FullFee", "PaymentTypeID") VALUES ('Toddler care __T__', false, pt)
         RETURNING "RateBookDetailDescriptionID" INTO dd;
@@ -45,7 +52,9 @@ BEGIN
     UPDATE "tblSchedule" SET "StopDate" = NULL WHERE "ScheduleID" = sch;
     INSERT INTO "tlkpRMRDescription" ("RMRDescription") VALUES ('RMR __T__') RETURNING "RMRDescriptionID" INTO rmr;
     INSERT INTO "tlkpRegionalMarketRate" ("RMRDescriptionID", "EffectiveDate", "ProviderTypeID", "AgeBracketID", "CareTimeID", "RateTypeID", "Rate")
-        VALUES (rmr, '2025-07-01', ptp, ab, ct, rt, 1111.22), (rmr, '2026-07-01', ptp, ab, ct, rt, 1333.44);
+        VALUES (rmr, '2025-07-01', ptp, ab, ct, rt, 11.22), (rmr, '2026-07-01', ptp, ab, ct, rt, 33.44);
+    UPDATE "tblProvider" SET "RMRDescriptionID" = rmr, "ProviderTypeID" = ptp WHERE "ProviderID" = prov;
+    UPDATE "tblScheduleDetail" SET "RateTypeID" = rt WHERE "ScheduleID" = sch;
     INSERT INTO "tlkpSchoolDistrict" ("SchoolDistrictID", "SchoolDistrict") VALUES (sd, 'District __T__');
     INSERT INTO "tblSchool" ("SchoolID", "SchoolName", "SchoolDistrictID", "Inactive")
         SELECT coalesce(max("SchoolID"), 0) + 1, 'School __T__', sd, false FROM "tblSchool";
@@ -65,4 +74,44 @@ BEGIN
         "TrustlineResultsID" = rt, "TrustlineResultsDate" = '2026-02-07',
         "TrustlineSpecialistID" = (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__') WHERE "ProviderID" = prov;
     UPDATE "tblAPLedger" SET "ExportDate" = '2026-03-07' WHERE "ProviderID" = prov AND "Exported";
+    INSERT INTO "tlkpStatus" ("Status", "RedFlag", "StatusInactive") VALUES ('Moving __T__', true, false) RETURNING "StatusID" INTO rt;
+    INSERT INTO "tlnkFamilyStatus" ("FamilyID", "StatusID", "StatusStartDate", "StatusMemo") VALUES (fam, rt, '2026-02-01', 'Memo fam __T__');
+    INSERT INTO "tlkpChildStatus" ("ChildStatus", "ChildStatusRedFlag", "ChildStatusInactive") VALUES ('Waiting __T__', false, false) RETURNING "ChildStatusID" INTO rt;
+    INSERT INTO "tlnkChildStatus" ("ChildStatusID", "ChildID", "StatusID", "StatusStartDate", "StatusMemo")
+        SELECT coalesce(max("ChildStatusID"), 0) + 1, kid, rt, '2026-02-01', 'Memo kid __T__' FROM "tlnkChildStatus";
+    INSERT INTO "tlkpProviderStatus" ("ProviderStatus", "ProviderStatusRedFlag", "ProviderStatusInactive") VALUES ('Review __T__', false, false) RETURNING "ProviderStatusID" INTO rt;
+    INSERT INTO "tlnkProviderStatus" ("ProviderStatusID", "ProviderID", "StatusID", "StatusStartDate", "StatusMemo")
+        SELECT coalesce(max("ProviderStatusID"), 0) + 1, prov, rt, '2026-02-01', 'Memo prov __T__' FROM "tlnkProviderStatus";
+    INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID")
+        VALUES (prov, '2026-02-01', '2026-02-15', 'Request __T__', 1, 1) RETURNING "ProviderRequestDocumentationID" INTO rt;
+    INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocument") VALUES ('License __T__') RETURNING "ProviderRequiredDocumentID" INTO ct;
+    INSERT INTO "tlnkProviderRequestDocumentationDetail" ("ProviderRequestDocumentationID", "ProviderRequiredDocumentID") VALUES (rt, ct);
+    INSERT INTO "tlkpProviderNOATemplate" ("NOA", "NOATermination", "Certificate", "RequestForDocumentation", "Spanish", "NOAText", "Letter")
+        VALUES (false, false, false, true, false, 'Please call us __T__', true) RETURNING "ProviderNOATemplateID" INTO ct;
+    INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID", "TemplateID")
+        VALUES (prov, '2026-02-01', '2026-02-15', 'Letter __T__', 1, 1, ct);
+    INSERT INTO "tblClassroomTeacher" ("ClassroomID", "LastName", "FirstName", "StartDate", "PrimaryTeacher")
+        SELECT "ClassroomID", 'Teach__T__', 'Tia', '2026-01-01', true FROM "tblClassroom" WHERE "ProviderID" = prov;
+    rt := (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__');
+    INSERT INTO "tlnkFamilyReminder" ("FamilyReminderID", "FamilyID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
+        SELECT (SELECT coalesce(max("FamilyReminderID"), 0) FROM "tlnkFamilyReminder") + n, fam, rt, CASE n WHEN 1 THEN current_date + 5 ELSE '2026-02-10' END,
+            CASE n WHEN 1 THEN 'Recertify __T__' ELSE 'Income proof __T__' END, n = 2 FROM generate_series(1, 2) n;
+    INSERT INTO "tlnkProviderReminder" ("ProviderID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
+        VALUES (prov, rt, current_date + 5, 'Visit __T__', false);
+    INSERT INTO "tblProgram" ("ProgramName", "ProgramCode", "Inactive", "RMRDescriptionID", "UseProviderRMR")
+        VALUES ('New program __T__', 'N__T__', false, 0, false) RETURNING "ProgramID" INTO ct;
+    INSERT INTO "tblProgramTransfer" ("UserID", "ProgramIDOriginal", "ProgramIDNew")
+        SELECT 1, "ProgramID", ct FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
+    INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate",
+        "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
+        "ExportDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "TransferDate")
+    VALUES ('2026-04-05', 3, 7003, fam, kid, ct, sch, prov, '2026-01-01', '2026-01-31', pt, 0, 0, 456.78, 1, 456.78, false, 1, false, true,
+        '2026-04-06', false, 0, false, false, false, false, '2026-04-10');
+    INSERT INTO "tblProviderGarnishment" ("ProviderID", "GarnishmentType", "GarnishmentRate", "GarnishmentTotal", "StartDate", "StopDate", "PayTo")
+        VALUES (prov, 1, 20, 200, '2026-05-01', '2026-12-31', prov) RETURNING "ProviderGarnishmentID" INTO ct;
+    INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "ProviderGarnishmentID",
+        "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
+        "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
+    SELECT '2026-06-05', 4, 7004, fam, kid, "ProgramID", sch, prov, ct, '2026-05-01', '2026-05-31', pt, 0, 0, -20.25, 1, -20.25, false, 1, false, false,
+        false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
 END $$;

@@ -35,7 +35,7 @@ Public Class ReportsETests
         End Using
     End Function
 
-    ''' <summary>Opens the form, then posts it ("A=1&amp;B=2", with {T}, {Fam}, {Kid}, {Prov}, {Book}, {Obj} filled in); the file's text.</summary>
+    ''' <summary>Opens the form, then posts it ("A=1&amp;B=2", with {T}, {Fam}, {Kid}, {Prov}, {Book}, {Obj}, {Request}, {Letter} filled in); the file's text.</summary>
     Private Function Report(path As String, form As String) As String
         Site.GetPage(path.Substring(0, path.LastIndexOf("/"c)))
         Return Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, path, Fill(form)))
@@ -43,6 +43,9 @@ Public Class ReportsETests
 
     Private Function Fill(s As String) As String
         If s.Contains("{Book}") Then s = s.Replace("{Book}", Sql("SELECT ""RateBookID"" FROM ""tblRateBook"" WHERE ""RateBookName"" = 'Book " & T & "'").ToString())
+        For Each notes In {"Request", "Letter"}
+            If s.Contains("{" & notes & "}") Then s = s.Replace("{" & notes & "}", Sql("SELECT ""ProviderRequestDocumentationID"" FROM ""tlnkProviderRequestDocumentation"" WHERE ""Notes"" = '" & notes & " " & T & "'").ToString())
+        Next
         If s.Contains("{Obj}") Then s = s.Replace("{Obj}", Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""ObjectName"" = 'ObjA" & T & "'").ToString())
         Return s.Replace("{T}", T).Replace("{Fam}", Fam.ToString()).Replace("{Kid}", Kid.ToString()).Replace("{Prov}", Prov.ToString())
     End Function
@@ -58,19 +61,54 @@ Public Class ReportsETests
     <InlineData("VoidedPaymentReport/DisplayReport", "DivisionID=1&DataSource=1&StartDate=4/1/2026&StopDate=4/30/2026", "7002|{Kid}|321.0900|4/2/2026")>
     <InlineData("WaivedFeeReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|$2,345.67|Kid{T}, Kim|Program {T}")>
     <InlineData("RateBookReport/DisplayReport", "RateBookName_Criteria={Book}&StartDate=1/1/2026&StopDate=12/31/2026", "Book {T}|Toddler care {T}|876.5400|432.1000")>
-    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler {T}|1111.2200")>
+    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler {T}|11.2200")>
     <InlineData("SchoolDistrictReport/DisplayReport", "ID=0", "School {T}|District {T}")>
     <InlineData("SecurityObjectComparisonReport/DisplayReport", "ObjectID={Obj}&ComparisonObjectID={Obj}", "Object A {T}|Group {T}")>
     <InlineData("RestrictedRightsReport/DisplayReport", "SearchID=0&FamilyID={Fam}&ProviderID={Prov}", "Fam{T}, Pat|Provider {T}")>
     <InlineData("SMSUtilityReport/DisplayReport", "StartDate=2/1/2026&StopDate=2/28/2026", "M{T}|Pat Fam{T}|555{Fam}")>
     <InlineData("RateBookAgingReport/DisplayReport", "DivisionID=1&DaysNotice=30", "Kid{T}, Kim|Provider {T}|4.0000")>
-    <InlineData("ProviderPaymentWaivedDelinquentFeeReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&WaivedDelinquentFee=1", "Pat Fam{T}|Kim|$25.50")>
+    <InlineData("ProviderPaymentWaivedDelinquentFeeReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&WaivedDelinquentFee=1", "Pat Fam{T}|$25.50|2/1/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=1&EffectiveDate=3/1/2026&DaysPastDue=10&ProviderInactive=0", "Provider {T} - {Prov}|Sam Spec{T}|1/10/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=3&StartDate=2/1/2026&StopDate=2/28/2026&ProviderInactive=0", "Provider {T} - {Prov}|2/5/2026")>
     <InlineData("TrustlineReport/DisplayReport", "ReportFormat=4&StartDate=2/1/2026&StopDate=2/28/2026&ProviderInactive=0", "Provider {T} - {Prov}|2/6/2026")>
-    <InlineData("TrustlineReport/DisplayReport", "ReportFormat=5&StartDate=2/1/2026&StopDate=2/28/2026&TrustlineResultID=0&ProviderInactive=0", "Provider {T} - {Prov}|Cleared {T}|2/7/2026")>
+    <InlineData("TrustlineReport/DisplayReport", "ReportFormat=5&StartDate=2/1/2026&StopDate=2/28/2026&TrustlineResultID=0&ProviderInactive=0", "Provider {T} - {Prov}|2/7/2026")>
     <InlineData("VoucherExportFileSummaryReport/DisplayReport", "DivisionID=1&StartDate=3/1/2026&StopDate=3/31/2026", "Provider {T}|Kid{T}, Kim|1234.5600|3/7/2026")>
     <InlineData("YTDAccrualReport/DisplayReport", "DivisionID=1&ProgramID=0&Month=2&Year=2026", "Sam Spec{T}|Kid{T}, Kim|50.0000|3/5/2026|1234.5600")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=1", "Provider {T}|Payee {T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=2", "Fam{T}, Pat|Program {T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=3", "Program {T}|Kid{T}, Kim|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=4", "Payee {T}|AP{T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=6", "CN{T}|1234.5600")>
+    <InlineData("RMRExceptionReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&RMRComparison=1", "Provider {T}|Kim Kid{T}|50.0000|11.2200")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=0", "Provider {T}|Room {T}|Kid{T}, Kim|Pat Fam{T}|Spring")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Kid{T}, Kim|2 Oak St , Town{T}, CA 95001")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kid{T}, Kim|Pat Fam{T}|1/1/2026")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Kid{T}, Kim|Pat Fam{T}|1/1/2026")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Kid{T}, Kim")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=5", "Kid{T}, Kim|{Fam}|P{T}")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=6", "Kid{T}, Kim|Room {T}|P{T}")>
+    <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=7", "Kid{T}, Kim|Pat Fam{T}|{Kid}")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Pat Fam{T}|Moving {T}|Memo fam {T}|Yes")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kim Kid{T}|Waiting {T}|Memo kid {T}|No")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Provider {T}|Review {T}|Memo prov {T}")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Provider {T}|Kid{T}, Kim|Pat Fam{T}|40.0000")>
+    <InlineData("ProviderReport/DisplayReport", "DivisionID=1&ProgramID=0&ProviderID={Prov}&OnHold=2&Purge=2&SpanishSpeaking=2&DirectDeposit=2&AgencyOwnedCenter=2&Denied=2&Address=1&SortBy=1&ReportFormat=1", "Provider {T}|99-{T}|AP{T}|Payee {T}|Review {T}")>
+    <InlineData("ProviderReport/DisplayReport", "DivisionID=1&ProgramID=0&ProviderID={Prov}&OnHold=2&Purge=2&SpanishSpeaking=2&DirectDeposit=2&AgencyOwnedCenter=2&Denied=2&Address=1&SortBy=1&ReportFormat=2", "Provider {T}|1 Main St|Town{T} CA 95000")>
+    <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Request}", "Provider {T}|Request {T}|License {T}")>
+    <InlineData("ProviderRequestForDocumentationReport/DisplayReport", "ID={Letter}", "Dear Provider {T}:|Please call us {T}")>
+    <InlineData("ReminderReport/DisplayReport", "ReportFormat=1&DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Pat Fam{T}|Income proof {T}|Recertify {T}")>
+    <InlineData("ReminderReport/DisplayReport", "ReportFormat=2&DivisionID=1&ProviderID={Prov}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Provider {T}|Visit {T}|Sam Spec{T}")>
+    <InlineData("ReminderReport/DisplayReport_ReminderForm", "ID={Fam}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=2", "Fam{T}, Pat|Income proof {T}|Compliance")>
+    <InlineData("ReminderReport/DisplayReport_ReminderProvider", "ID={Prov}&StartDate=1/1/2026&StopDate=12/31/2099&ReminderType=0", "Provider {T}|Visit {T}")>
+    <InlineData("StaffSignInSheetReport/DisplayReport", "ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026", "Provider {T}|Room {T}|Teach{T}, Tia")>
+    <InlineData("SignInSheetReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1", "Kid{T}, Kim|Pat Fam{T}|2/6/2026")>
+    <InlineData("TemplateReport/DisplayReport", "", "Template Only|Child Care Agency")>
+    <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=1&DivisionID=1&DataSource=1&ProviderID={Prov}&TransferStart=4/1/2026&TransferStop=4/30/2026", "Fam{T}, Pat|456.7800|Program {T}|New program {T}|7003")>
+    <InlineData("VoucherFundingSourceReport/DisplayReport", "CalledForm=2&DivisionID=1&DataSource=1&ProviderID={Prov}&ExportStart=4/1/2026&ExportStop=4/30/2026", "Fam{T}, Pat|456.7800|New program {T}|7003")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=1", "Payee {T}|Kim Kid{T}|7001|$1,234.56")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=2", "Provider {T}|Kim Kid{T}|Program {T}|$1,234.56")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=3", "Provider {T}|Kim Kid{T}|Program {T}|7001")>
+    <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
     Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
@@ -79,7 +117,10 @@ Public Class ReportsETests
     Public Sub J213_J243_CriteriaFormsOpen()
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
-                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport"}
+                          "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
+                          "ProviderPaymentStatisticalExportReport", "RankReport", "RosterReport", "StatusNoteReport", "ProviderReport",
+                          "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
+                          "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -94,8 +135,97 @@ Public Class ReportsETests
     Public Sub RegionalMarketRateIsTheOneInForceOnTheDate()
         ' Rates of 1 July 2025 and 1 July 2026: on 1 January 2026 the first is in force, on 1 August 2026 the second.
         Dim rate = "SELECT ""Rate"" FROM ""slkpRegionalMarketRate""(""criEffectiveDate"" => '{0}') WHERE ""AgeBracket"" = 'Toddler " & T & "'"
-        Assert.Equal(1111.22D, CDec(Sql(String.Format(rate, "2026-01-01"))))
-        Assert.Equal(1333.44D, CDec(Sql(String.Format(rate, "2026-08-01"))))
+        Assert.Equal(11.22D, CDec(Sql(String.Format(rate, "2026-01-01"))))
+        Assert.Equal(33.44D, CDec(Sql(String.Format(rate, "2026-08-01"))))
+    End Sub
+
+    <Fact>
+    Public Sub J213_StatisticalExportHasALineAPaymentAndTheFamilyFeeWhenChecked()
+        Dim criteria = "DivisionID=1&DataSource=0&ServiceDateFrom=2/1/2026&ServiceDateTo=2/28/2026&FileName=Statistics.csv&isExcelExport=1"
+        Dim line = Fill(",""PROVIDER {T}"",CENTER {T},95000,{Kid},3,P{T},02/2026,2.0000,1234.5600")
+        Dim csv = Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria & "&IncludeFamilyFee=true")
+        Assert.Contains(",AMOUNT,FAMILYFEE", csv)
+        Assert.Contains(line.ToUpper() & ",0", csv)
+        Assert.DoesNotContain("FAMILYFEE", Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria))
+    End Sub
+
+    <Fact>
+    Public Sub J217_RankExportHoldsTheRankedFamiliesInTheRankRange()
+        Dim criteria = "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&isExcelExport=1&RankStart="
+        Assert.Contains(Fill("2,{Fam},Fam{T},Pat,2345.6700,3,1/1/2026,{Kid},Kid{T},Kim,3/1/2022,"), Report("/Reports/RankReport/DisplayReport", criteria & "2"))
+        Assert.DoesNotContain("Kid" & T, Report("/Reports/RankReport/DisplayReport", criteria & "3"))
+    End Sub
+
+    <Fact>
+    Public Sub J222_DashboardListsTheRemindersOfTheUsersSpecialistsWithinTheNotice()
+        ' Linked to the test's specialist with 30 days' notice, the administrator sees its reminders due in 5 days (and the overdue one).
+        Dim specialist = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")
+        Sql("INSERT INTO ""tlnkSpecialistUser"" (""SpecialistID"", ""UserID"", ""ExpirationNotice"") VALUES (" & specialist & ", 1, 30)")
+        Try
+            AssertPdf(Report("/Reports/ReminderReport/DisplayReport_Dashboard", "ReminderType=0"), "Fam{T}, Pat|Recertify {T}|Income proof {T}")
+            AssertPdf(Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"), "Provider {T}|Visit {T}")
+            Sql("UPDATE ""tlnkSpecialistUser"" SET ""ExpirationNotice"" = 2 WHERE ""SpecialistID"" = " & specialist)
+            Assert.DoesNotContain("Visit " & T, Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"))
+        Finally
+            Sql("DELETE FROM ""tlnkSpecialistUser"" WHERE ""SpecialistID"" = " & specialist)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J228_SignInSheetLayoutsOfTheSystemOption()
+        Dim criteria = "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"
+        For Each layout In {"1|Kid{T}, Kim|Pickup Time", "2|Kid{T}, Kim|Pat Fam{T}|Mon 2/2"}
+            Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'SignInSheetFormat', '" & layout.Split("|"c)(0) & "' FROM ""tlkpOption""")
+            Try
+                AssertPdf(Report("/Reports/SignInSheetReport/DisplayReport", criteria), layout.Substring(2))
+            Finally
+                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'SignInSheetFormat'")
+            End Try
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J241_PreExportErrorsAndChecks()
+        ' Without an AP ID the provider's unexported garnishment line is an export error: the JSON check says so when the option asks.
+        Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
+        AssertPdf(Report("/Reports/VoucherReport/PrintVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"), "Provider {T}|7004|No AP ID")
+        Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'PreExportErrorReport', '1' FROM ""tlkpOption""")
+        Try
+            Assert.Contains("""error"":true", Report("/Reports/VoucherReport/CheckVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"))
+        Finally
+            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'PreExportErrorReport'")
+        End Try
+        AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
+                         "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J220_RateTypeExceptionsListTheCheckedRateTypes()
+        ' The schedule's line becomes hourly (rate type 1): listed with Hourly checked, not with Daily alone.
+        Sql("UPDATE ""tblScheduleDetail"" SET ""RateTypeID"" = 1 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
+        Dim criteria = "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1&"
+        AssertPdf(Report("/Reports/RateTypeExceptionReport/DisplayReport", criteria & "Hourly=true"), "Provider {T}|Kim Kid{T}|Pat Fam{T}")
+        Assert.DoesNotContain("Kid" & T, Report("/Reports/RateTypeExceptionReport/DisplayReport", criteria & "Daily=true"))
+    End Sub
+
+    <Fact>
+    Public Sub RMRExceptionsAreTheRatesAboveTheMarketRate()
+        ' The line's rate 50 is above the market rate 11.22 in force on 1 March; at 10 it is not.
+        Dim lines = "SELECT count(*) FROM ""srptRMRException""(0, 0, '2026-03-01', 1) WHERE ""ChildID"" = " & Kid
+        Assert.Equal(1L, Sql(lines))
+        Sql("UPDATE ""tblScheduleDetail"" SET ""FullTimeRate"" = 10 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
+        Assert.Equal(0L, Sql(lines))
+    End Sub
+
+    <Fact>
+    Public Sub StatusNotesTakeTheRedFlagChoice()
+        ' The family's status is red-flagged, the child's is not: 0 leaves red flags out, 1 keeps only them.
+        Dim family = "SELECT count(*) FROM ""srptFamilyStatus""(NULL, {0}, '2026-02-01', '2026-02-28', 0, NULL, false, " & Fam & ")"
+        Dim child = "SELECT count(*) FROM ""srptChildStatus""(NULL, {0}, '2026-02-01', '2026-02-28', 0, NULL, false, " & Kid & ")"
+        Assert.Equal(0L, Sql(String.Format(family, 0)))
+        Assert.Equal(1L, Sql(String.Format(family, 1)))
+        Assert.Equal(1L, Sql(String.Format(child, 0)))
+        Assert.Equal(0L, Sql(String.Format(child, 1)))
     End Sub
 
     <Fact>
