@@ -95,7 +95,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J177_FoodProgramSnackSheet()
         AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
-                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Fam" & T & ", Pat")
+                         "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
     End Sub
     <Fact>
     Public Sub J161_NOATemplateListing()

@@ -1170,3 +1170,30 @@ LANGUAGE sql STABLE AS $$
     FROM fam f JOIN members m ON m."FamilyID" = f."FamilyID"
     ORDER BY f."PrimaryLastName", f."FamilyID", m.dt, m.ln, m.fn
 $$;
+
+-- The initial (snack sign-in) sheet: for each business week (Monday to Friday) of the dates, the children scheduled
+-- that week in each classroom, with its primary parent; the semester is Spring to June, else Fall. AgencyOwnedCenter 1 keeps
+-- agency-owned centers, 0 the others, 2 all; SortChild 1 sorts by parent. (Reports J177 and J184 run it; the
+-- initial sheet report sends its criteria as doubles.)
+CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortChild" double precision DEFAULT 0)
+RETURNS TABLE ("Semester" text, "SemesterYear" integer, "ChildName" text, "ParentName" text, "ClassName" text,
+               "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp, "ProviderName" text, "ClassroomID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (SELECT DISTINCT CASE WHEN extract(month FROM w) <= 6 THEN 'Spring' ELSE 'Fall' END, extract(year FROM w)::int,
+           c."LastName" || ', ' || c."FirstName" "ChildName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName" "ParentName",
+           cl."ClassName", w "BusinessWeekStart", w + interval '4 days', pr."ProviderName" "ProviderName", s."ClassroomID"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
+    WHERE s."StartDate" <= w + interval '4 days' AND coalesce(s."StopDate", w) >= w
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+    ) x
+    ORDER BY x."ProviderName", x."ClassName", x."BusinessWeekStart", CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
+$$;
