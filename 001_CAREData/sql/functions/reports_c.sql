@@ -157,29 +157,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 6, date_trunc('month', v."ExportDate"), date_trunc('month', v."TransferDate")
 $$;
 
--- The children scheduled in the provider's classrooms during the week, for the snack sign-in sheet. The semester is
--- Fall from July, else Spring. AgencyOwnedCenter 1 keeps agency-owned centers only.
-CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
-    "criClassroomID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSortChild" integer DEFAULT 0)
-RETURNS TABLE ("ProviderName" text, "ClassroomID" integer, "ClassName" text, "ChildName" text, "ParentName" text,
-               "Semester" text, "SemesterYear" integer, "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp)
-LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT pr."ProviderName", s."ClassroomID", cl."ClassName", c."LastName" || ', ' || c."FirstName",
-           f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
-           CASE WHEN extract(month FROM "criStartDate") >= 7 THEN 'Fall' ELSE 'Spring' END, extract(year FROM "criStartDate")::int,
-           "criStartDate", "criStopDate"
-    FROM "tblSchedule" s
-    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
-    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
-    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
-    WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
-      AND ("criDivisionID" = 0 OR f."DivisionID" = "criDivisionID") AND ("criProviderID" = 0 OR s."ProviderID" = "criProviderID")
-      AND ("criClassroomID" = 0 OR s."ClassroomID" = "criClassroomID") AND ("criAgencyOwnedCenter" <> 1 OR pr."AgencyOwnedCenter")
-    ORDER BY 1, 3, 4
-$$;
-
 -- The NOA templates of the setup screen's list.
 CREATE OR REPLACE FUNCTION "sfrmSetupNOATemplate_lstNOATemplate"()
 RETURNS TABLE ("NOATemplateID" integer, "NOACategory" text, "TemplateType" text, "NOAText" text, "Spanish" text)
@@ -1075,8 +1052,9 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- A family's statement: the A/R ledger lines in the period (charges positive, payments and credits negative), each
--- with the running balance after the balance brought forward (PriorCharges: the lines before StartDate); the period's
--- charges (CurrentCharges); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
+-- line's amount as its Balance (the report sums them as it goes), the first with the balance brought forward added
+-- (PriorCharges, on the first line: the lines before StartDate); each line's charge (CurrentCharges, summed by the
+-- report); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
 -- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
 -- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
@@ -1115,8 +1093,9 @@ LANGUAGE sql STABLE AS $$
            a."AgencyName", a."Address1", a."Phone", a."City", a."State", a."ZipCode", a."City" || ', ' || a."State" || ' ' || a."ZipCode",
            "criStartDate", "criStopDate", l."ProgramID", l."InvoiceID", l."InvoiceDate", to_char(l.d, 'MM/DD/YYYY'), coalesce(l."Description", t."TransactionType"),
            CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, CASE WHEN l."Total" < 0 THEN -l."Total" ELSE 0 END,
-           f.prior + sum(l."Total") OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID"), f.prior,
-           sum(CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END) OVER (PARTITION BY f."FamilyID"), f."PaymentPlanDate",
+           l."Total" + CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
+           CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
+           CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, f."PaymentPlanDate",
            CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
     FROM fam f
     JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
@@ -1190,4 +1169,31 @@ LANGUAGE sql STABLE AS $$
            m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o
     FROM fam f JOIN members m ON m."FamilyID" = f."FamilyID"
     ORDER BY f."PrimaryLastName", f."FamilyID", m.dt, m.ln, m.fn
+$$;
+
+-- The initial (snack sign-in) sheet: for each business week (Monday to Friday) of the dates, the children scheduled
+-- that week in each classroom, with its primary parent; the semester is Spring to June, else Fall. AgencyOwnedCenter 1 keeps
+-- agency-owned centers, 0 the others, 2 all; SortChild 1 sorts by parent. (Reports J177 and J184 run it; the
+-- initial sheet report sends its criteria as doubles.)
+CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortChild" double precision DEFAULT 0)
+RETURNS TABLE ("Semester" text, "SemesterYear" integer, "ChildName" text, "ParentName" text, "ClassName" text,
+               "BusinessWeekStart" timestamp, "BusinessWeekStop" timestamp, "ProviderName" text, "ClassroomID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM (SELECT DISTINCT CASE WHEN extract(month FROM w) <= 6 THEN 'Spring' ELSE 'Fall' END, extract(year FROM w)::int,
+           c."LastName" || ', ' || c."FirstName" "ChildName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName" "ParentName",
+           cl."ClassName", w "BusinessWeekStart", w + interval '4 days', pr."ProviderName" "ProviderName", s."ClassroomID"
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+    CROSS JOIN generate_series(date_trunc('week', "criStartDate"), "criStopDate", interval '7 days') w
+    WHERE s."StartDate" <= w + interval '4 days' AND coalesce(s."StopDate", w) >= w
+      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+      AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
+      AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
+    ) x
+    ORDER BY x."ProviderName", x."ClassName", x."BusinessWeekStart", CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
 $$;
