@@ -168,11 +168,13 @@ Public Class UtilitiesScreenTests
         Dim fromID = TestData.NextID("ProgramID")
         Dim toID = TestData.NextID("ProgramID")
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
-        Sql("INSERT INTO ""tblProgramTransfer"" (""UserID"", ""ProgramIDOriginal"", ""ProgramIDNew"") VALUES (1, @p0, @p1)", fromID, toID)
+        Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
+        Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
+            Assert.Contains("<td>" & fromID & "</td><td>" & toID & "</td>", Site.GetPage("/Utilities/ProgramTransfer"))
             Assert.Contains("""result"":true", Site.Post("/Utilities/ProgramTransfer/Transfer", "EffectiveDate", "2026-12-01", "IncludeFuture", "false"))
         Finally
-            Sql("DELETE FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
+            Site.Post("/Utilities/ProgramTransfer/Delete/" & pairID.ToString() & "?parentId=0")
         End Try
         Assert.Equal(New Date(2026, 11, 30), CDate(Sql("SELECT ""StopDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, fromID)))
         Assert.Equal(New Date(2026, 12, 1), CDate(Sql("SELECT ""StartDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, toID)))
