@@ -62,12 +62,20 @@ Public Class UtilitiesScreenTests
     End Sub
 
     <Fact>
-    Public Sub ARestrictedRightOnAFamilyIsAddedListedAndDeleted()
-        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", NewUser(1, Nothing)))
+    Public Sub ARestrictedRightOnAFamilyTakesEffectForItsUser()
+        Dim logon = NewUser(1, Nothing)
+        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon))
         Dim familyID = NewFamily(Nothing, 1)
-        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, "UserID", userID.ToString(), "ObjectTypeID", "0",
-                  "ObjectID", familyID.ToString(), "Notes", "restricted", "CanView", "true", "CanAdd", "false", "CanEdit", "false", "CanDelete", "false")
+        Dim session = SignIn(logon, "Passw0rd1")
+        Dim right = Function(canView As String) {"UserID", userID.ToString(), "ObjectTypeID", "0", "ObjectID", familyID.ToString(), "Notes", "restricted",
+                                                 "CanView", canView, "CanAdd", "false", "CanEdit", "false", "CanDelete", "false"}
+        Dim refused = "Security rights for this form have not been granted."
+
+        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false"))
         Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
+        Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
+        Site.Post("/Utilities/UserRestrictedRights/Update/" & familyID & "?parentId=" & userID, right("true"))
+        Assert.DoesNotContain(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
         Site.Post("/Utilities/UserRestrictedRights/RightsDelete", "UserID", userID.ToString(), "ObjectTypeID", "0", "ID", familyID.ToString())
         Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
     End Sub
