@@ -10,9 +10,22 @@
         <input type="hidden" name="LanguageID" value="" />
         <input type="button" id="Find" value="Find" />
     </form>
+    <p><label for="Template">Template</label> <select id="Template"><option value=""></option></select></p>
     <% Html.RenderPartial("_SendForm", New List(Of CAREData.SMSUtility_lstFamilyProvider_Result)) %>
     <script type="text/javascript">
         // The contacts matching the criteria come from the Filter JSON action.
+        // The templates of the chosen kind come from RequerySMSTemplates; picking one puts its text in the message.
+        function careTemplates() {
+            var r = new XMLHttpRequest(); r.open("GET", "<%= Url.Action("RequerySMSTemplates") %>?ObjectTypeID=" + document.getElementById("ObjectTypeID").value);
+            r.onload = function () {
+                var s = document.getElementById("Template"); s.innerHTML = "<option value=''></option>";
+                JSON.parse(r.responseText).template.forEach(function (t) { s.add(new Option(t.TemplateType, t.Text)); });
+            };
+            r.send();
+        }
+        careTemplates();
+        document.getElementById("ObjectTypeID").onchange = careTemplates;
+        document.getElementById("Template").onchange = function () { document.getElementById("Message").value = this.value; };
         document.getElementById("Find").onclick = function () {
             var f = document.getElementById("FilterForm"), q = [];
             Array.prototype.forEach.call(f.elements, function (e) { if (e.name) q.push(e.name + "=" + encodeURIComponent(e.value)); });
