@@ -62,12 +62,20 @@ Public Class UtilitiesScreenTests
     End Sub
 
     <Fact>
-    Public Sub ARestrictedRightOnAFamilyIsAddedListedAndDeleted()
-        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", NewUser(1, Nothing)))
+    Public Sub ARestrictedRightOnAFamilyTakesEffectForItsUser()
+        Dim logon = NewUser(1, Nothing)
+        Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon))
         Dim familyID = NewFamily(Nothing, 1)
-        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, "UserID", userID.ToString(), "ObjectTypeID", "0",
-                  "ObjectID", familyID.ToString(), "Notes", "restricted", "CanView", "true", "CanAdd", "false", "CanEdit", "false", "CanDelete", "false")
+        Dim session = SignIn(logon, "Passw0rd1")
+        Dim right = Function(canView As String) {"UserID", userID.ToString(), "ObjectTypeID", "0", "ObjectID", familyID.ToString(), "Notes", "restricted",
+                                                 "CanView", canView, "CanAdd", "false", "CanEdit", "false", "CanDelete", "false"}
+        Dim refused = "Security rights for this form have not been granted."
+
+        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false"))
         Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
+        Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
+        Site.Post("/Utilities/UserRestrictedRights/Update/" & familyID & "?parentId=" & userID, right("true"))
+        Assert.DoesNotContain(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
         Site.Post("/Utilities/UserRestrictedRights/RightsDelete", "UserID", userID.ToString(), "ObjectTypeID", "0", "ID", familyID.ToString())
         Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
     End Sub
@@ -168,11 +176,13 @@ Public Class UtilitiesScreenTests
         Dim fromID = TestData.NextID("ProgramID")
         Dim toID = TestData.NextID("ProgramID")
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
-        Sql("INSERT INTO ""tblProgramTransfer"" (""UserID"", ""ProgramIDOriginal"", ""ProgramIDNew"") VALUES (1, @p0, @p1)", fromID, toID)
+        Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
+        Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
+            Assert.Contains("<td>" & fromID & "</td><td>" & toID & "</td>", Site.GetPage("/Utilities/ProgramTransfer"))
             Assert.Contains("""result"":true", Site.Post("/Utilities/ProgramTransfer/Transfer", "EffectiveDate", "2026-12-01", "IncludeFuture", "false"))
         Finally
-            Sql("DELETE FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
+            Site.Post("/Utilities/ProgramTransfer/Delete/" & pairID.ToString() & "?parentId=0")
         End Try
         Assert.Equal(New Date(2026, 11, 30), CDate(Sql("SELECT ""StopDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, fromID)))
         Assert.Equal(New Date(2026, 12, 1), CDate(Sql("SELECT ""StartDate"" FROM ""tlnkChildProgram"" WHERE ""ChildID"" = @p0 AND ""ProgramID"" = @p1", childID, toID)))
