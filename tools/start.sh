@@ -1,14 +1,14 @@
 #!/usr/bin/env bash
 # Starts CARE (README "Start"): builds the site, starts PostgreSQL (tools/db.sh), lays out site/,
 # starts fastcgi-mono-server4 and nginx on 127.0.0.1 and prints the address. tools/stop.sh stops them.
-# Settings: CARE_PORT (nginx, default 8080), CARE_FCGI_PORT (default CARE_PORT+1), CARE_PGPORT (default 5433),
-# CARE_SMS_PORT (the SMS gateway stand-in, default CARE_PORT+2).
+# Settings: CARE_PORT (nginx, default 8080), CARE_FCGI_PORT (default CARE_PORT+100), CARE_PGPORT (default 5433),
+# CARE_SMS_PORT (the SMS gateway stand-in, default CARE_PORT+200).
 set -euo pipefail
 cd "$(dirname "$0")/.."
 ROOT=$PWD
 PORT=${CARE_PORT:-8080}
-FCGI_PORT=${CARE_FCGI_PORT:-$((PORT + 1))}
-SMS_PORT=${CARE_SMS_PORT:-$((PORT + 2))}
+FCGI_PORT=${CARE_FCGI_PORT:-$((PORT + 100))}
+SMS_PORT=${CARE_SMS_PORT:-$((PORT + 200))}
 RUN=$ROOT/.run
 SITE=$ROOT/site
 export MONO_IOMAP=all
