@@ -39,7 +39,7 @@ Public Class SetupScreenTests
     <InlineData("Employer")>
     <InlineData("Ethnicity")>
     <InlineData("FamilyFeeDescription")>
-    <InlineData("FamilyFeeSchedule", "FamilyFeeDescription", Skip:="Its list shows 20 rows a page: after the whole suite the new row is not on the first (passes alone).")>
+    <InlineData("FamilyFeeSchedule", "FamilyFeeDescription", "/ListContentByEffectiveDate?IsNew=false&Size=0&EffectiveDate=01/01/2026&DescriptionID=")>
     <InlineData("FamilyMember")>
     <InlineData("FamilyNOACategory")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
@@ -99,7 +99,7 @@ Public Class SetupScreenTests
     <InlineData("VendorType")>
     <InlineData("ZipCodeGroup")>
     <InlineData("ZipCodeGroupZipCode")>
-    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing)
+    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing, Optional listedUnderParent As String = Nothing)
         Dim path = "/Setup/" & screen
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
         Dim add = Site.GetPage(path & "/Add")
@@ -115,7 +115,9 @@ Public Class SetupScreenTests
         Dim created = Site.Post(FormAction(add), fields)
         Dim id = Regex.Match(created, path & "/Edit/(\d+)\?").Groups(1).Value
         Assert.True(id <> "", "Create did not show the new row: " & created)
-        Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(path))
+        ' A list of many pages is read where it shows the parent's rows alone.
+        Dim list = path & If(listedUnderParent Is Nothing, "", listedUnderParent & parentId)
+        Assert.Contains(path & "/Edit/" & id & "?", Site.GetPage(list))
 
         Dim edit = Site.GetPage(path & "/Edit/" & id)
         Dim changed = Filled(edit, tag, tag & "E")
@@ -124,7 +126,7 @@ Public Class SetupScreenTests
         If changed.Contains(tag & "E") Then Assert.Contains(tag & "E", updated)
 
         Assert.Contains("successfully deleted", Site.Post(path & "/Delete/" & id))
-        Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(path))
+        Assert.DoesNotContain(path & "/Edit/" & id & "?", Site.GetPage(list))
         If parent IsNot Nothing Then Site.Post("/Setup/" & parent & "/Delete/" & parentId)
     End Sub
 
