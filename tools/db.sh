@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Starts CARE's PostgreSQL (127.0.0.1, port ${CARE_PGPORT:-5433}, data folder .run/pg) when it is not
 # running, creates role and database "care" (password "care"), and loads 001_CAREData/sql:
-# schema.sql and seed.sql when the database is empty, functions/*.sql every time (replaced in place).
+# schema.sql and seed.sql when the database is empty, functions/*.sql when they changed (replaced in place).
 # Used by the start command, tools/test.sh and .ci/run. Safe to run again.
 set -euo pipefail
 cd "$(dirname "$0")/.."
@@ -40,7 +40,7 @@ for f in "${FUNCS[@]}"; do LOAD+=(-f "$f"); done
 if [ "$(psql_as care care -c "SELECT count(*) = 0 FROM pg_tables WHERE schemaname = 'public'")" = t ]; then
   # Empty database: schema, functions and seed in one transaction.
   psql_as care care -1 -f "$SQL/schema.sql" "${LOAD[@]}" -f "$SQL/seed.sql"
-else
+elif [ "$(cat "${FUNCS[@]}" | md5sum)" != "$(cat .run/functions.md5 2>/dev/null)" ]; then
   # Loaded before: the functions are dropped and created again, so new ones land and a changed
   # parameter list leaves no stale overload behind.
   psql_as care care -1 -c "DO \$\$DECLARE f regprocedure; BEGIN
@@ -49,4 +49,6 @@ else
       EXECUTE 'DROP FUNCTION ' || f;
     END LOOP; END\$\$" "${LOAD[@]}"
 fi
+# Unchanged functions are not loaded again: a session that is running them (a test) would lose them.
+cat "${FUNCS[@]}" | md5sum > .run/functions.md5
 echo "PostgreSQL: 127.0.0.1:$PORT database care (user care)"

@@ -19,7 +19,7 @@ Public Class PaymentScreenTests
         Me.Site = site
     End Sub
 
-    <Fact(Skip:="Passes alone and after the attendance and fee tests; after the whole suite the attendance page lists no day (order dependence not yet traced).")>
+    <Fact>
     Public Sub ProviderPaymentEntryCalculatesFromAttendanceAndSubmitsToTheQueue()
         Dim c = PaymentCase.Create()
         Assert.Contains("Provider Payment Entry", Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"))
