@@ -1406,7 +1406,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
 $$;
 
--- The number of attendance sheets the criteria select (the screen's count before printing).
+-- The number of attendance sheets the criteria select (the screen's count before printing). A table, so that it is planned
+-- with the criteria's values (as a single value its query was planned without them and ran for minutes on many schedules).
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
     "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
@@ -1419,7 +1420,7 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT
     "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criReportFormatID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProviderSpecialistID" integer DEFAULT 0,
-    "criPaymentTechnicianID" integer DEFAULT 0, OUT "TimeSheetCount" integer)
+    "criPaymentTechnicianID" integer DEFAULT 0) RETURNS TABLE ("TimeSheetCount" integer)
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::int FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
         "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
