@@ -515,3 +515,6 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
         ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- utilities: the case number input mask switch that the system options screen reads without a default (off: one mask).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'MultipleCaseNumberMask', 'False' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'MultipleCaseNumberMask');

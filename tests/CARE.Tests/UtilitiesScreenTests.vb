@@ -44,6 +44,7 @@ Public Class UtilitiesScreenTests
         Site.Post("/Security/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
         Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
         Assert.Equal("True", Site.Post("/Utilities/Group/CopyGroupRights", "GroupsFrom", "1", "GroupsTo", groupID.ToString()))
+        Assert.Contains("{""ID"":" & groupID & ",""Name"":""" & groupName & """", Site.GetPage("/Utilities/Security/Groups"))
         Assert.Contains("<h2>Security</h2>", Site.GetPage("/Security/Group/Show?rolename=" & groupName))
         Dim right = Sql("SELECT ""SecurityID"" FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0 ORDER BY 1 LIMIT 1", groupID).ToString()
         Assert.Equal("The update worked", Site.GetPage("/Security/Group/Update?checked=false&type=View&value=" & right))
@@ -140,6 +141,7 @@ Public Class UtilitiesScreenTests
             Dim page = Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "PasswordExpirationDays", "45")
             Assert.Contains("The option was successfully updated!", page)
             Assert.Contains("value=""45""", page)
+            Assert.Equal("{""result"":false}", Site.GetPage("/Utilities/SystemOption/GetCaseNumberInputMaskSysOpt"))
             Assert.True(CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""AuditLogDetail"" LIKE 'PasswordExpirationDays: Old - %, New - 45'")) > 0)
         Finally
             Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "PasswordExpirationDays", "0")
@@ -237,6 +239,13 @@ Public Class UtilitiesScreenTests
             """WaiveFoodProgramEligibility"", ""InitialStateMedian"") VALUES (@p0, 1, '1990-01-01', 3, 3500, 1, false, false, false)", familyID)
         Site.Post("/Utilities/UpdateUtilities/UpdateFamilyFee", "EffectiveDate", "1990-12-01")
         Assert.Equal(2, CInt(Sql("SELECT ""Rank"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = @p0 AND ""EffectiveDate"" = '1990-12-01'", familyID)))
+
+        Dim providerID = Sql("WITH t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES (@p0, true) RETURNING ""ProviderTypeID"") " &
+            "INSERT INTO ""tblProvider"" (""ProviderName"", ""ProviderTypeID"", ""ProviderCategory"", ""HoldPayments"", ""AbsenceCharge"", ""FCCNetwork"", ""Relative"", ""Denied"", " &
+            """SpanishSpeaking"", ""Paperless"", ""TrustlineApproval"", ""AgencyOwnedCenter"", ""Purge"", ""ICReport"", ""RMRDescriptionID"", ""LimitPrograms"", ""InitialSave"") " &
+            "SELECT @p0, ""ProviderTypeID"", 1, false, false, false, false, false, false, false, false, false, false, false, 0, 0, true FROM t RETURNING ""ProviderID""", "Exempt " & TestData.UniqueText())
+        Site.Post("/Utilities/UpdateUtilities/UpdateIndependanceContractor")
+        Assert.True(CBool(Sql("SELECT ""ICReport"" FROM ""tblProvider"" WHERE ""ProviderID"" = @p0", providerID)))
     End Sub
 
     <Fact>

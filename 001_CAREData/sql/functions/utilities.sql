@@ -523,3 +523,17 @@ LANGUAGE sql AS $$
                         ORDER BY s."FamilyIncome" DESC LIMIT 1) r
     WHERE l."EffectiveDate" < "criEffectiveDate"
 $$;
+
+-- Independent contractors: a provider is reported as one (ICReport, read by the independent contractor report)
+-- when its provider type is license-exempt, and not otherwise.
+CREATE OR REPLACE FUNCTION "spUpdateIndependanceContractor_CARENet"() RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tblProvider" p SET "ICReport" = t."ProviderTypeExempt"
+    FROM "tlkpProviderType" t WHERE t."ProviderTypeID" = p."ProviderTypeID" AND p."ICReport" IS DISTINCT FROM t."ProviderTypeExempt"
+$$;
+
+-- The provider payment queue's sort choices: the orders that ProviderPaymentQueueSummary takes as criSortBy.
+CREATE OR REPLACE FUNCTION "ProviderPaymentQueueSortList"() RETURNS TABLE ("ID" integer, "Name" text)
+LANGUAGE sql IMMUTABLE AS $$
+    VALUES (0, 'Queue ID'), (1, 'Provider Name'), (2, 'Child Name'), (3, 'Service Date'), (4, 'Control Number')
+$$;

@@ -151,7 +151,8 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             ViewData("Roles") = GetGroups()
 
-            Return Json(ViewData("Roles"), "text/json", JsonRequestBehavior.AllowGet)
+            ' The groups' own fields: their users and rights lead back to the group, which the serializer refuses.
+            Return Json((From g As Group In CType(ViewData("Roles"), IEnumerable) Select g.ID, g.Name, g.DisplayLicenseExpirationNotice), "text/json", JsonRequestBehavior.AllowGet)
 
         End Function
 

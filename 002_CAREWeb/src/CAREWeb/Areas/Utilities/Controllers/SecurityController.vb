@@ -124,7 +124,8 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
         <HttpGet>
         Function Groups() As ActionResult
-            Return Json(GroupRepository.List(), "text/json", JsonRequestBehavior.AllowGet)
+            ' The groups' own fields: their users and rights lead back to the group, which the serializer refuses.
+            Return Json(GroupRepository.List().Select(Function(g) New With {g.ID, g.Name, g.DisplayLicenseExpirationNotice}), "text/json", JsonRequestBehavior.AllowGet)
         End Function
 
         ''' <summary>
