@@ -44,7 +44,11 @@ Public Class UtilitiesScreenTests
         Site.Post("/Security/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
         Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
         Assert.Equal("True", Site.Post("/Utilities/Group/CopyGroupRights", "GroupsFrom", "1", "GroupsTo", groupID.ToString()))
-        Assert.Contains("{""ID"":" & groupID & ",""Name"":""" & groupName & """", Site.GetPage("/Utilities/Security/Groups"))
+        Dim listed = "{""ID"":" & groupID & ",""Name"":""" & groupName & """"
+        Assert.Contains(listed, Site.GetPage("/Utilities/Security/Groups"))
+        Assert.Contains(listed, Site.GetPage("/Security/Group/Groups"))
+        Dim licence = Sql("SELECT ""Value"" FROM ""tblSystemSetup"" WHERE ""Field"" = 'LicenseNo'").ToString()
+        Assert.Contains("The license has been successfully updated!", Site.Post("/Utilities/Security/UpdateLicense", "LicenseNo", licence))
         Assert.Contains("<h2>Security</h2>", Site.GetPage("/Security/Group/Show?rolename=" & groupName))
         Dim right = Sql("SELECT ""SecurityID"" FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0 ORDER BY 1 LIMIT 1", groupID).ToString()
         Assert.Equal("The update worked", Site.GetPage("/Security/Group/Update?checked=false&type=View&value=" & right))

@@ -75,7 +75,6 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
             listOfObjectNames.Add("ComplianceTaskBatchForm")
             listOfObjectNames.Add("ClearPPQLockForm")
             listOfObjectNames.Add("ProgramTransferForm")
-            listOfObjectNames.Add("ProgramTransferForm")
             listOfObjectNames.Add("SMSUtilityForm")
             listOfObjectNames.Add("Family9600QueueForm")
             listOfObjectNames.Add("8501LockQueueForm")
