@@ -197,7 +197,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>
-    <Fact(Skip:="Passes alone; after the whole suite the family's reminder list does not show the new reminder (order dependence not yet traced).")>
+    <Fact>
     Public Sub ReminderIsAddedChangedAndDeleted()
         Dim id = AddFamily("Rem" & TestData.UniqueText())
         Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")

@@ -94,7 +94,7 @@ BEGIN
         SELECT "ClassroomID", 'Teach__T__', 'Tia', '2026-01-01', true FROM "tblClassroom" WHERE "ProviderID" = prov;
     rt := (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__');
     INSERT INTO "tlnkFamilyReminder" ("FamilyReminderID", "FamilyID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
-        SELECT (SELECT coalesce(max("FamilyReminderID"), 0) FROM "tlnkFamilyReminder") + n, fam, rt, CASE n WHEN 1 THEN current_date + 5 ELSE '2026-02-10' END,
+        SELECT "spGetNextID"('FamilyReviewID'), fam, rt, CASE n WHEN 1 THEN current_date + 5 ELSE '2026-02-10' END,
             CASE n WHEN 1 THEN 'Recertify __T__' ELSE 'Income proof __T__' END, n = 2 FROM generate_series(1, 2) n;
     INSERT INTO "tlnkProviderReminder" ("ProviderID", "SpecialistID", "DueDate", "Description", "ComplianceEntry")
         VALUES (prov, rt, current_date + 5, 'Visit __T__', false);
