@@ -58,14 +58,8 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub FamilyFeeIsCalculatedFromTheIncomeBracket()
         Dim id = AddFamily("Fee" & TestData.UniqueText())
-        Dim incomeFeeID = CInt(Sql("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Test schedule') RETURNING ""FamilyFeeDescriptionID""),
-                f AS (INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"")
-                      SELECT '2020-01-01', 3, v.i, v.ft, v.pt, 0, v.r, d.""FamilyFeeDescriptionID"" FROM d, (VALUES (2000, 5, 3, 1), (3000, 10, 6, 2)) v(i, ft, pt, r)),
-                u AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT ""FamilyFeeDescriptionID"" FROM d) WHERE ""FamilyID"" = " & id & ")
-            INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"")
-            VALUES (" & id & ", 0, '2024-01-01', '2024-02-01', 3, 0, false, false, true) RETURNING ""IncomeFeeID"""))
-        Sql("WITH s AS (INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID"")
-            INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") SELECT " & incomeFeeID & ", s.""IncomeSourceID"", a FROM s, unnest(ARRAY[1500, 1000]) a")
+        AddFeeSchedule(id)
+        Dim incomeFeeID = AddIncomeRecord(id, "2024-01-01", 1500, 1000)
 
         Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/CalculateFamilyFees"
         Dim fee = Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString())
@@ -74,6 +68,48 @@ Public Class FamilyScreenTests
 
         Sql("UPDATE ""tlnkFamilyIncome"" SET ""IncomeAmount"" = 2000 WHERE ""IncomeFeeID"" = " & incomeFeeID & " AND ""IncomeAmount"" = 1500")
         Assert.Contains("""FTFee"":10.0000,""PTFee"":6.0000,""Rank"":2", Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString()))
+    End Sub
+
+    ''' <summary>Gives a family its own fee schedule for size 3: income 2000 brings fees 5/3 (rank 1, 40th percentile),
+    ''' 3000 fees 10/6 (rank 2, 85th).</summary>
+    Private Shared Sub AddFeeSchedule(id As Integer)
+        Sql("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Test schedule') RETURNING ""FamilyFeeDescriptionID""),
+                f AS (INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"")
+                      SELECT '2020-01-01', 3, v.i, v.ft, v.pt, v.p, v.r, d.""FamilyFeeDescriptionID"" FROM d, (VALUES (2000, 5, 3, 40, 1), (3000, 10, 6, 85, 2)) v(i, ft, pt, p, r))
+            UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT ""FamilyFeeDescriptionID"" FROM d) WHERE ""FamilyID"" = " & id)
+    End Sub
+
+    ''' <summary>An income record of size 3 in effect from the date, with income lines of the amounts; its ID.</summary>
+    Private Shared Function AddIncomeRecord(id As Integer, effectiveDate As String, ParamArray amounts As Integer()) As Integer
+        Return CInt(Sql("WITH h AS (INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"")
+                VALUES (" & id & ", 0, '" & effectiveDate & "', '" & effectiveDate & "', 3, 0, false, false, true) RETURNING ""IncomeFeeID""),
+                s AS (INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID""),
+                i AS (INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") SELECT h.""IncomeFeeID"", s.""IncomeSourceID"", a FROM h, s, unnest(ARRAY[" & String.Join(",", amounts) & "]) a)
+            SELECT ""IncomeFeeID"" FROM h"))
+    End Function
+
+    ''' <summary>An income change notice generated with no template chosen takes its category's template, with the family's
+    ''' current and prior income, fee and size in place of its codes; an income that reaches the bracket of the
+    ''' MaxStateMedianFamilyIncomePercentage option's percentile is reported as over it, one below as not.</summary>
+    <Fact>
+    Public Sub IncomeChangeNoticeIsGeneratedWithItsIncomeCodes()
+        Dim id = AddFamily("Gen" & TestData.UniqueText())
+        AddFeeSchedule(id)
+        Dim prior = AddIncomeRecord(id, "2024-01-01", 2500), current = AddIncomeRecord(id, "2025-01-01", 3200)
+        Dim code = TestData.UniqueText()
+        Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('MaxStateMedianFamilyIncomePercentage', 'FamilyIncomeExceedsMaxPercentNotification');
+             INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('MaxStateMedianFamilyIncomePercentage', '85'), ('FamilyIncomeExceedsMaxPercentNotification', '1');
+             WITH c AS (INSERT INTO ""tlkpNOACategory"" (""NOACategory"", ""NOACategoryCode"") VALUES ('Income change', '" & code & "') RETURNING ""NOACategoryID"")
+             INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
+             SELECT 0, ""NOACategoryID"", 'Income', 'From @@PrevIncome to @@CurIncome, fee @@PrevFeesFT to @@CurFeesFT, size @@CurSize.', false, false, false, false, false, false, false, false, false, false, false, false, false, false FROM c")
+        Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/"
+        Assert.Contains("""IncomeExcess"":true,""IncomeExceedsMaxPercent"":85", Site.GetPage(path & "CheckIncomeExceedsMaxPercent?familyIncomeFeeHistoryID=" & current))
+        Assert.Contains("""IncomeExcess"":false", Site.GetPage(path & "CheckIncomeExceedsMaxPercent?familyIncomeFeeHistoryID=" & prior))
+
+        Dim query = "?familyID=" & id & "&EffectiveDate=01/15/2026&NOACategoryCode=" & code & "&NewIncomeRecord=false"
+        Assert.Contains("value=""" & code & """", Site.GetPage(path & "NOATemplateSelection" & query & "&GenerateNOAOption=1"))
+        Dim notice = CInt(Regex.Match(Site.GetPage(path & "GenerateNOA" & query & "&TemplateID=0"), """NOAID"":(\d+)").Groups(1).Value)
+        Assert.Equal("From $2,500.00 to $3,200.00, fee $5.00 to $10.00, size 3. True", Sql("SELECT ""NOAText"" || ' ' || initcap(""Change""::text) FROM ""tlnkFamilyNOA"" WHERE ""FamilyNOAID"" = " & notice & " AND ""FamilyID"" = " & id))
     End Sub
 
     ''' <summary>Runs SQL on the test database (CARE_PGPORT); the first value it returns.</summary>
@@ -368,6 +404,7 @@ Public Class FamilyScreenTests
         Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
         Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
         Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
+        Assert.Contains("name=""Tue2""", Site.GetPage(screen & "WeekDaysPopup?WeeklySchedule=20&Counter=2"))
         Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
                   "RowCount", "1", "Hours1", "4", "StartTime1", "09:00", "StopTime1", "13:00", "Tuesday1", "true")
         Dim scheduleID = Sql("SELECT ""FamilyServiceNeedScheduleID"" FROM ""tblFamilyServiceNeedSchedule"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()

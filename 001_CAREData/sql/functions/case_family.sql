@@ -765,4 +765,58 @@ LANGUAGE sql AS $$
     FROM (SELECT NULL) x LEFT JOIN "tlnkProviderLog" l ON l."ProviderLogID" = "criProviderLogID"
     RETURNING "FamilyNotesID"
 $$;
+
+-- The NOA template that an income record's notice takes when none is chosen (FamilyIncomeFeeHistory/GenerateNOA,
+-- the child program and schedule screens): the first of the templates NOATemplateList offers the family.
+CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criNOACategoryCode" text DEFAULT NULL)
+RETURNS smallint
+LANGUAGE sql STABLE AS $$
+    SELECT t."NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") t LIMIT 1
+$$;
+
+-- An income record's fee line: its subsidy income total (from its income lines), size and the fee bracket that total
+-- reaches in the family's schedule on its fee date (none when it reaches no bracket).
+CREATE OR REPLACE FUNCTION "cf_IncomeFeeBracket"("criIncomeFeeID" integer)
+RETURNS TABLE ("FamilyID" integer, "EffectiveDate" timestamp, "IncomeTotal" numeric, "Size" smallint, "WaiveFee" boolean,
+    "FTFee" numeric, "PTFee" numeric, "Percentile" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT h."FamilyID", h."EffectiveDate", t."IncomeTotal", h."Size", h."WaiveFee", fee."FTFee", fee."PTFee", fee."Percentile"
+    FROM "tblFamilyIncomeFeeHistory" h
+    CROSS JOIN LATERAL "sfrmFamilyIncomeFee_IncomeTotal"(h."IncomeFeeID") t
+    LEFT JOIN LATERAL "spGetFamilyFee"(h."FamilyID", coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate"), h."Size", t."IncomeTotal",
+        (SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"(h."FamilyID", coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate")) g)) fee ON true
+    WHERE h."IncomeFeeID" = "criIncomeFeeID"
+$$;
+
+-- Whether an income record's income reaches the MaxStateMedianFamilyIncomePercentage option's percentile of the state
+-- median income (FamilyIncomeFeeHistory/CheckIncomeExceedsMaxPercent): the bracket its income total reaches carries
+-- that percentile or a higher one. A row (its family, the option as a fraction) when it does; none when it does not
+-- or the option is unset.
+CREATE OR REPLACE FUNCTION "FamilyIncomeExceedsMaxPercent"("criIncomeFeeID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "MaxPercentage" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT b."FamilyID", m.pct / 100
+    FROM "cf_IncomeFeeBracket"("criIncomeFeeID") b,
+         (SELECT nullif(regexp_replace(coalesce((SELECT o."criValue" FROM "spGetSetupOption"('MaxStateMedianFamilyIncomePercentage') o), ''), '[^0-9.]', '', 'g'), '')::numeric AS pct) m
+    WHERE m.pct > 0 AND b."Percentile" >= m.pct
+$$;
+
+-- The income codes of a family's notice (FamilyIncomeFeeHistoryRepository.ReplaceIncomeCodes): the income total,
+-- full-time and part-time fee and size of the income record in effect on the notice's date, and of the one before it.
+-- (The family ID comes as a bigint, a Long where the command is made.)
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOAEdit_IncomeChange"("criFamilyID" bigint DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("CurrentIncomeTotal" numeric, "PriorIncomeTotal" numeric, "CurrentFullTimeFee" numeric, "PriorFullTimeFee" numeric,
+    "CurrentPartTimeFee" numeric, "PriorPartTimeFee" numeric, "CurrentSize" smallint, "PriorSize" smallint)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT b.*, row_number() OVER (ORDER BY h."EffectiveDate" DESC, h."IncomeFeeID" DESC) AS n
+        FROM "tblFamilyIncomeFeeHistory" h CROSS JOIN LATERAL "cf_IncomeFeeBracket"(h."IncomeFeeID") b
+        WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" <= coalesce("criEffectiveDate", localtimestamp))
+    SELECT c."IncomeTotal", p."IncomeTotal",
+           CASE WHEN c."WaiveFee" THEN 0 ELSE coalesce(c."FTFee", 0) END, CASE WHEN p."WaiveFee" THEN 0 ELSE p."FTFee" END,
+           CASE WHEN c."WaiveFee" THEN 0 ELSE coalesce(c."PTFee", 0) END, CASE WHEN p."WaiveFee" THEN 0 ELSE p."PTFee" END,
+           c."Size", p."Size"
+    FROM r c LEFT JOIN r p ON p.n = 2 WHERE c.n = 1
+$$;
 RESET check_function_bodies;
