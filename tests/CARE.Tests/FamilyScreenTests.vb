@@ -179,6 +179,48 @@ Public Class FamilyScreenTests
         Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
     End Sub
 
+    ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required documents; its
+    ''' request for documentation leaves a reminder and a case note naming them; a VALSATRO ST112 form keeps each child's
+    ''' days and hours of care; the hours text copies the child's schedule memo; templates of its type and action are offered.</summary>
+    <Fact>
+    Public Sub NoticeKeepsItsChildrenSchedulesDocumentsAndCareHours()
+        Dim data As New AttendanceFeeData(), text = "Template " & TestData.UniqueText(), document = "Doc " & TestData.UniqueText()
+        Dim id = data.FamilyID.ToString(), noaPath = "/CaseManagement/FamilyNOA/"
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING;
+             UPDATE ""tblSchedule"" SET ""Memo"" = 'Mon-Fri 8-1' WHERE ""ScheduleID"" = " & data.ScheduleID & ";
+             DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'CopyScheduleMemoTextToHoursTextForNewFamilyNOA';
+             INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '1');
+             INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
+             VALUES (5, 0, 'Approval', '" & text & "', false, false, true, false, false, false, false, false, false, false, false, false, false, false)")
+        Site.Post(noaPath & "Create", "FamilyID", id, "NOADate", "03/01/2025", "EffectiveDate", "03/15/2025", "AppealDate", "03/20/2025", "NOAText", "Kids", "FamilyNOATypeID", "5")
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id).ToString(), keys = "?parentID=" & id & "&id=" & noa
+        Dim row = Regex.Match(Site.GetPage(noaPath & "ChildrenSelector" & keys), "name=""FamilyNOAChildproviderid"" value=""(\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateChildrenListing", "FamilyNOAID", noa, "FamilyNOAChildproviderid", row, "providerID", data.ProviderID.ToString(), "includeOnNOA", "True")
+        row = Regex.Match(Site.GetPage(noaPath & "ScheduleSelector" & keys & "&effectiveDate=03/15/2025&NOATypeID=5"), "name=""FamilyNOAChildScheduleid"" value=""(\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateScheduleListing", "FamilyNOAID", noa, "FamilyNOAChildScheduleid", row, "includeOnNOA", "True", "IncludeClosedSched", "False")
+        Assert.Equal(data.ChildID & " " & data.ProviderID & " " & data.ScheduleID, Sql("SELECT concat_ws(' ', p.""ChildID"", p.""ProviderID"", s.""ScheduleID"") FROM ""tlnkFamilyNOAChildProvider"" p JOIN ""tlnkFamilyNOAChildSchedule"" s USING (""FamilyNOAID"") WHERE ""FamilyNOAID"" = " & noa))
+
+        Dim doc = Sql("INSERT INTO ""tlkpRequiredDocument"" (""RequiredDocumentCode"", ""RequiredDocument"", ""Inactive"") VALUES ('RD', '" & document & "', false) RETURNING ""RequiredDocumentID""").ToString()
+        Assert.Contains(document, Site.GetPage(noaPath & "RequiredDocumentSelector" & keys & "&languageID=2"))
+        Site.Post(noaPath & "UpdateDocuments" & keys, "LanguageID", "2", "assigned_documents", doc)
+        For Each kind In {"1", "2"}
+            Site.GetPage(noaPath & "GenerateReminder_CaseNotesAtRequestForDoc?NOAID=" & noa & "&GenerationTypeID=" & kind)
+        Next
+        Assert.Equal("2025-03-15 Request for documentation: " & document, Sql("SELECT ""DueDate""::date || ' ' || ""Description"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains(document & ", due 03/15/2025", Site.GetPage("/CaseManagement/Family/CaseNotes/" & id))
+
+        Dim form = Site.GetPage(noaPath & "DisplayActionForm?selectedNOATypeID=2&selectedAction=InitialApproval&DALLAFENFormatID=11&ZENROVEXFormatID=0&parentID=" & id & "&familyNOAID=" & noa & "&EffectiveDate=03/15/2025")
+        Dim line = Regex.Match(form, "name=""(DaysOfCare_\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateAction/" & noa & "?NOATypeID=2&parentId=" & id, "ViewURL", "~/Areas/CaseManagement/Views/FamilyNOA/DALLAFEN/VALSATRO/ST112.ascx", "selectedAction", "InitialApproval",
+                  "DALLAFENFormatID", "11", "ZENROVEXFormatID", "0", line, "Mon-Fri", line.Replace("Days", "Hours"), "25")
+        Assert.Equal("Mon-Fri 25", Sql("SELECT ""DaysOfCare"" || ' ' || ""HoursOfCare"" FROM ""tlnkFamilyNOA_VALSATRO_ST112_Child"" WHERE ""FamilyNOAID"" = " & noa))
+
+        Assert.Contains("""MemoText"":""Mon-Fri 8-1""", Site.GetPage(noaPath & "CopyScheduleMemoTextToHoursText?FamilyID=" & id & "&EffectiveDate=03/15/2025"))
+        Dim flags = String.Concat({"Determination", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "Spanish"}.Select(Function(f) "&" & f & "=false"))
+        Assert.Contains(text, Site.GetPage(noaPath & "RequeryNOATemplates?FamilyID=" & id & "&NOATypeID=5&EffectiveDate=03/15/2025&InitialApproval=true" & flags))
+        Assert.DoesNotContain(text, Site.GetPage(noaPath & "RequeryNOATemplates?FamilyID=" & id & "&NOATypeID=5&EffectiveDate=03/15/2025&InitialApproval=false" & flags.Replace("Denied=false", "Denied=true")))
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>
@@ -457,7 +499,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>A family document uploaded with its file (multipart, as the Add form sends it): listed with its category,
-    ''' its file served back, its description changed with the file kept, and deleted.</summary>
+    ''' its file served back, its description changed with the file kept, a new file uploaded in its place, and deleted.</summary>
     <Fact>
     Public Sub DocumentIsUploadedServedChangedAndDeleted()
         Dim id = AddFamily("Doc" & TestData.UniqueText())
@@ -474,6 +516,8 @@ Public Class FamilyScreenTests
         fields(3) = "April stub"
         Assert.Contains("<td>April stub</td>", PostFile("/CaseManagement/FamilyLaserficheDocument/Update?familyID=" & id & "&familyDocumentID=" & document, "FileUpload2", Nothing, fields))
         Assert.Equal(text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
+        PostFile("/CaseManagement/FamilyLaserficheDocument/Upload?familyID=" & id & "&familyDocumentID=" & document, "FileUpload1", "new " & text)
+        Assert.Equal("new " & text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
         Site.Post("/CaseManagement/FamilyLaserficheDocument/Delete?familyID=" & id & "&familyDocumentID=" & document)
         Assert.DoesNotContain("April stub", Site.GetPage("/CaseManagement/Family/Documents/" & id))
     End Sub

@@ -819,4 +819,240 @@ LANGUAGE sql STABLE AS $$
            c."Size", p."Size"
     FROM r c LEFT JOIN r p ON p.n = 2 WHERE c.n = 1
 $$;
+
+-- The templates a notice may copy its text from (FamilyNOA/RequeryNOATemplates): those of the notice's type and
+-- language that serve one of the notice's checked actions (all of the type when none is checked), of no program or
+-- of the notice's program (else of a program one of the family's children is scheduled in on the date).
+CREATE OR REPLACE FUNCTION "CopyNOATemplate"("criNOATypeID" integer DEFAULT NULL, "criDetermination" boolean DEFAULT false,
+    "criInitialApproval" boolean DEFAULT false, "criChange" boolean DEFAULT false, "criRecertification" boolean DEFAULT false,
+    "criDenied" boolean DEFAULT false, "criTerminated" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false,
+    "criDelinquentFee" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false,
+    "criReqRcpt" boolean DEFAULT false, "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false,
+    "criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criSpanish" boolean DEFAULT false, "criLanguage" integer DEFAULT NULL)
+RETURNS TABLE ("NOATemplateID" smallint, "NOACategory" text, "TemplateType" text, "Spanish" boolean, "NOAText" text,
+    "ActionJustificationText" text)
+LANGUAGE sql STABLE AS $$
+    WITH cri(f) AS (SELECT ARRAY["criDetermination", "criInitialApproval", "criChange", "criRecertification", "criDenied",
+        "criTerminated", "criPaymentChange", "criDelinquentFee", "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist"])
+    SELECT t."NOATemplateID", c."NOACategory", t."TemplateType", t."Spanish", t."NOAText", t."ActionJustification"
+    FROM "tlkpNOATemplate" t LEFT JOIN "tlkpNOACategory" c ON c."NOACategoryID" = t."NOACategoryID", cri
+    WHERE t."NOATypeID" = "criNOATypeID" AND t."Spanish" = coalesce("criSpanish", false)
+      AND (NOT (true = ANY (cri.f)) OR EXISTS (SELECT 1 FROM unnest(cri.f, ARRAY[t."Determination", t."InitialApproval", t."Change",
+            t."Recertification", t."Denied", t."Terminated", t."PaymentChange", t."DelinquentFee", t."Referral", t."Ineligibility",
+            t."ReqRcpt", t."ReqChange", t."Checklist"]) x(asked, serves) WHERE x.asked AND x.serves))
+      AND (t."ProgramID" IS NULL OR t."ProgramID" = "criProgramID" OR ("criProgramID" IS NULL AND t."ProgramID" IN (
+            SELECT d."ProgramID" FROM "tblScheduleDetail" d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID"
+            JOIN "tblChild" ch ON ch."ChildID" = s."ChildID"
+            WHERE ch."FamilyID" = "criFamilyID"
+              AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", current_date)
+              AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date))))
+    ORDER BY t."TemplateType", t."NOATemplateID"
+$$;
+
+-- The children a notice lists (FamilyNOA/ChildrenSelector): the working rows made for it, each child with its
+-- provider and whether the notice includes it (kept on the notice, tlnkFamilyNOAChildProvider, or ticked here).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildProvider_ChildrenListing"("criUserID" integer DEFAULT NULL, "criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAChildProviderID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp,
+    "ProviderID" integer, "ProviderName" text, "IncludeOnNOA" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT t."FamilyNOAChildProviderID", t."ChildID", concat_ws(' ', c."FirstName", c."LastName"), c."BirthDate",
+           coalesce(t."ProviderID", k."ProviderID"), p."ProviderName", t."IncludeOnNOA" OR k."ChildID" IS NOT NULL
+    FROM "tmpFamilyNOAChildProvider" t
+    JOIN "tblChild" c ON c."ChildID" = t."ChildID"
+    LEFT JOIN LATERAL (SELECT x."ChildID", nullif(x."ProviderID", 0) AS "ProviderID" FROM "tlnkFamilyNOAChildProvider" x
+                       WHERE x."FamilyNOAID" = t."FamilyNOAID" AND x."ChildID" = t."ChildID" LIMIT 1) k ON true
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = coalesce(t."ProviderID", k."ProviderID")
+    WHERE t."FamilyNOAID" = "criFamilyNOAID"
+    ORDER BY c."BirthDate" NULLS LAST, t."FamilyNOAChildProviderID"
+$$;
+
+-- Saves the children ticked in the notice's working rows as the notice's children (with their providers, 0 for none).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildProvider_Save"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    DELETE FROM "tlnkFamilyNOAChildProvider" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildProvider" ("FamilyNOAID", "ChildID", "ProviderID")
+        SELECT "criFamilyNOAID", t."ChildID", coalesce(t."ProviderID", 0) FROM "tmpFamilyNOAChildProvider" t
+        WHERE t."FamilyNOAID" = "criFamilyNOAID" AND t."IncludeOnNOA";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The schedules a notice lists (FamilyNOA/ScheduleSelector): its working rows, the closed ones only when asked,
+-- each with the child, provider, dates and whether the notice includes it (kept on it or ticked here).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildSchedule_ScheduleListing"("criUserID" integer DEFAULT NULL, "criFamilyNOAID" integer DEFAULT NULL,
+    "criIncludeClosedSchedules" boolean DEFAULT false)
+RETURNS TABLE ("FamilyNOAChildScheduleID" integer, "ScheduleID" integer, "ChildName" text, "ProviderName" text,
+    "StartDate" timestamp, "StopDate" timestamp, "IncludeOnNOA" boolean, "Type" text, "ActiveSchedule" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT t."FamilyNOAChildScheduleID", t."ScheduleID", concat_ws(' ', c."FirstName", c."LastName"), p."ProviderName",
+           s."StartDate", s."StopDate",
+           t."IncludeOnNOA" OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = t."FamilyNOAID" AND x."ScheduleID" = t."ScheduleID"),
+           CASE WHEN t."ActiveSchedule" THEN 'Active' ELSE 'Closed' END, t."ActiveSchedule"
+    FROM "tmpFamilyNOAChildSchedule" t
+    JOIN "tblSchedule" s ON s."ScheduleID" = t."ScheduleID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE t."FamilyNOAID" = "criFamilyNOAID" AND (t."ActiveSchedule" OR coalesce("criIncludeClosedSchedules", false))
+$$;
+
+-- Saves the schedules ticked in the notice's working rows as the notice's schedules.
+CREATE OR REPLACE FUNCTION "FamilyNOAChildSchedule_Save"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    DELETE FROM "tlnkFamilyNOAChildSchedule" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID")
+        SELECT DISTINCT "criFamilyNOAID", t."ScheduleID" FROM "tmpFamilyNOAChildSchedule" t
+        WHERE t."FamilyNOAID" = "criFamilyNOAID" AND t."IncludeOnNOA";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- A request for documentation (FamilyNOA/GenerateReminder_CaseNotesAtRequestForDoc) leaves a dated trace on the family:
+-- the documents it asks for, due on its effective date, as a reminder (FamilyReminder_…), a review date
+-- (FamilyReviewDate_…) or a general case note (FamilyNotes_…, dated the notice's date). Each returns the rows made.
+CREATE OR REPLACE FUNCTION "cf_RequestedDocuments"("criFamilyNOAID" integer) RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT 'Request for documentation: ' || coalesce(string_agg(r."RequiredDocument", ', ' ORDER BY r."RequiredDocument"), '')
+    FROM "tlnkFamilyNOARequiredDocument" d JOIN "tlkpRequiredDocument" r ON r."RequiredDocumentID" = d."RequiredDocumentID"
+    WHERE d."FamilyNOAID" = "criFamilyNOAID"
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyReminder_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyReminder" ("FamilyReminderID", "FamilyID", "SpecialistID", "DueDate", "Description", "ComplianceEntry", "EntryUserID", "EntryDate")
+        SELECT "spGetNextID"('FamilyReviewID'), a."FamilyID", a."SpecialistID", a."EffectiveDate", "cf_RequestedDocuments"(a."FamilyNOAID"), false,
+               a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyReviewDate_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyReviewDate" ("FamilyID", "SpecialistID", "ReviewDate", "ReviewMemo", "EntryUserID", "EntryDate")
+        SELECT a."FamilyID", a."SpecialistID", a."EffectiveDate", "cf_RequestedDocuments"(a."FamilyNOAID"), a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyNotes_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyNotes" ("FamilyID", "NotesDate", "Notes", "FamilyNoteTypeID", "Viewed", "EntryUserID", "EntryDate")
+        SELECT a."FamilyID", a."NOADate", "cf_RequestedDocuments"(a."FamilyNOAID") || ', due ' || to_char(a."EffectiveDate", 'MM/DD/YYYY'),
+               (SELECT t."FamilyNoteTypeID" FROM "tlkpFamilyNoteType" t ORDER BY t."FamilyNoteTypeCode" = '01' DESC, t."FamilyNoteTypeID" LIMIT 1),
+               false, a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The hours text a notice copies (FamilyNOA/CopyScheduleMemoTextToHoursText): the memo of the schedule, in effect
+-- on the date, of the family's youngest child that has one.
+CREATE OR REPLACE FUNCTION "GetScheduleMemoForYoungestChildForFamilyNOA"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT s."Memo" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    WHERE c."FamilyID" = "criFamilyID" AND coalesce(s."Memo", '') <> ''
+      AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", current_date)
+      AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date)
+    ORDER BY c."BirthDate" DESC NULLS LAST, s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC LIMIT 1
+$$;
+
+-- The children a notice's family has in care on the notice's effective date (a schedule in effect then): the TALREVAN
+-- ST111 form lists them (first name, last name).
+CREATE OR REPLACE FUNCTION "cf_NOAChildrenInCare"("criFamilyNOAID" integer)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "ProviderID" integer, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (c."ChildID") c."ChildID", c."FirstName", c."LastName", s."ProviderID", c."BirthDate"
+    FROM "tlnkFamilyNOA" a JOIN "tblChild" c ON c."FamilyID" = a."FamilyID" JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+    WHERE a."FamilyNOAID" = "criFamilyNOAID"
+      AND coalesce(s."StartDate", '-infinity') <= a."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= a."EffectiveDate"
+    ORDER BY c."ChildID", s."StartDate" DESC NULLS LAST
+$$;
+
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_TALREVAN_ST111_Children"("criNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT k."FirstName", k."LastName" FROM "cf_NOAChildrenInCare"("criNOAID") k ORDER BY k."BirthDate" NULLS LAST, k."ChildID"
+$$;
+
+-- A termination form (TALREVAN or VALSATRO ST106) for a notice: made once, with its last day of service; the row's ID.
+CREATE OR REPLACE FUNCTION "cf_ST106Termination"(format text, noa integer, lastday timestamp) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE id integer;
+BEGIN
+    EXECUTE format('INSERT INTO %I ("FamilyNOAID", "LastDayOfService") VALUES ($1, $2) RETURNING "FamilyNOAST106TerminationID"',
+                   'tlnkFamilyNOA_' || format || '_ST106_Termination') INTO id USING noa, lastday;
+    RETURN id;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "sinsFamilyNOA_TALREVAN_ST106_Termination"("criFamilyNOAID" integer DEFAULT NULL,
+    "criLastDayOfService" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$ SELECT "cf_ST106Termination"('TALREVAN', "criFamilyNOAID", "criLastDayOfService") $$;
+
+CREATE OR REPLACE FUNCTION "sinsFamilyNOA_VALSATRO_ST106_Termination"("criFamilyNOAID" integer DEFAULT NULL,
+    "criLastDayOfService" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$ SELECT "cf_ST106Termination"('VALSATRO', "criFamilyNOAID", "criLastDayOfService") $$;
+
+-- The children of a VALSATRO ST106 or ST112 form (form 'ST106' or 'ST112') with their days and hours of care: the
+-- children in care on the notice's effective date get their line the first time the form lists them.
+CREATE OR REPLACE FUNCTION "cf_VALSATROChildren"(form text, noa integer)
+RETURNS TABLE ("LineID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE plpgsql AS $$
+DECLARE
+    tbl text := 'tlnkFamilyNOA_VALSATRO_' || form || '_Child';
+    idcol text := 'FamilyNOA' || form || 'ChildID';
+BEGIN
+    EXECUTE format('INSERT INTO %1$I ("FamilyNOAID", "ChildID", "ProviderID") SELECT $1, k."ChildID", k."ProviderID" FROM "cf_NOAChildrenInCare"($1) k
+                    WHERE NOT EXISTS (SELECT 1 FROM %1$I x WHERE x."FamilyNOAID" = $1 AND x."ChildID" = k."ChildID")', tbl) USING noa;
+    RETURN QUERY EXECUTE format('SELECT x.%2$I, x."ChildID", concat_ws('' '', c."FirstName", c."LastName"), x."ProviderID", coalesce(p."ProviderName", ''''),
+                    x."DaysOfCare", x."HoursOfCare" FROM %1$I x JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+                    LEFT JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID" WHERE x."FamilyNOAID" = $1 ORDER BY c."BirthDate" NULLS LAST, x.%2$I', tbl, idcol) USING noa;
+END
+$$;
+
+-- A line's days and hours of care, as the form posts them.
+CREATE OR REPLACE FUNCTION "cf_VALSATROChildUpdate"(form text, line integer, days text, hours text) RETURNS void
+LANGUAGE plpgsql AS $$
+BEGIN
+    EXECUTE format('UPDATE %I SET "DaysOfCare" = $2, "HoursOfCare" = $3 WHERE %I = $1', 'tlnkFamilyNOA_VALSATRO_' || form || '_Child',
+                   'FamilyNOA' || form || 'ChildID') USING line, days, hours;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOA_VALSATRO_ST106_Child"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAST106ChildID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE sql AS $$ SELECT * FROM "cf_VALSATROChildren"('ST106', "criFamilyNOAID") $$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOA_VALSATRO_ST112_Child"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAST112ChildID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE sql AS $$ SELECT * FROM "cf_VALSATROChildren"('ST112', "criFamilyNOAID") $$;
+
+CREATE OR REPLACE FUNCTION "supdFamilyNOA_VALSATRO_ST106_Child"("criFamilyNOAST106ChildID" integer DEFAULT NULL,
+    "criDaysOfCare" text DEFAULT NULL, "criHoursOfCare" text DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST106', "criFamilyNOAST106ChildID", "criDaysOfCare", "criHoursOfCare") $$;
+
+CREATE OR REPLACE FUNCTION "supdFamilyNOA_VALSATRO_ST112_Child"("criFamilyNOAST112ChildID" integer DEFAULT NULL,
+    "criDaysOfCare" text DEFAULT NULL, "criHoursOfCare" text DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST112', "criFamilyNOAST112ChildID", "criDaysOfCare", "criHoursOfCare") $$;
 RESET check_function_bodies;

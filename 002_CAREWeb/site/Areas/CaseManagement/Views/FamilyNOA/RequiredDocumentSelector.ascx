@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<% Html.RenderPartial("_Selector", Nothing, New ViewDataDictionary(ViewData) From {{"SelectorAction", Url.Action("UpdateDocuments", New With {.parentID = ViewData("FamilyID"), .id = ViewData("FamilyRequestForDocumentationID"), .LanguageID = ViewData("LanguageID")})}, {"SelectorField", "assigned_documents"}, {"Assigned", ViewData("AssignedDocuments")}, {"Unassigned", ViewData("UnassignedDocuments")}}) %>
