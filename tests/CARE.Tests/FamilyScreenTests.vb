@@ -447,6 +447,7 @@ Public Class FamilyScreenTests
         Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
         Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
         Assert.Contains("name=""Tue2""", Site.GetPage(screen & "WeekDaysPopup?WeeklySchedule=20&Counter=2"))
+        Assert.Contains("name=\u0027Memo\u0027 value=\u0027term\u0027", Site.Post(screen & "CloneScheduleContent", "Memo", "term"))
         Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
                   "RowCount", "1", "Hours1", "4", "StartTime1", "09:00", "StopTime1", "13:00", "Tuesday1", "true")
         Dim scheduleID = Sql("SELECT ""FamilyServiceNeedScheduleID"" FROM ""tblFamilyServiceNeedSchedule"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()

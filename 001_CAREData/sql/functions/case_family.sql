@@ -1055,4 +1055,98 @@ RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST106', "criFam
 CREATE OR REPLACE FUNCTION "supdFamilyNOA_VALSATRO_ST112_Child"("criFamilyNOAST112ChildID" integer DEFAULT NULL,
     "criDaysOfCare" text DEFAULT NULL, "criHoursOfCare" text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST112', "criFamilyNOAST112ChildID", "criDaysOfCare", "criHoursOfCare") $$;
+
+-- The CARE records import (Home/UpdateImportCARERecords) stages a file's lines in the timp* tables, then moves them:
+-- DeleteImportTables empties the stage; ImportTmpFamily adds each staged family not yet imported (its FamilyUniqueID
+-- not on a family), in its staged division, with its eligibilities, need statuses, income records (one a size and
+-- date, with its lines), notes and specialists; ImportTmpChild adds each staged child not yet imported to its family.
+CREATE OR REPLACE FUNCTION "DeleteImportTables"() RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE t text;
+BEGIN
+    FOR t IN SELECT table_name FROM information_schema.tables WHERE table_schema = current_schema() AND table_name LIKE 'timp%' LOOP
+        EXECUTE format('DELETE FROM %I', t);
+    END LOOP;
+    RETURN 0;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpFamily"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblFamily" ("FamilyUniqueID", "FirstServedDate", "CertStartDate", "CertStopDate", "TermDate", "PrimaryRelationshipID",
+        "PrimaryFirstName", "PrimaryLastName", "PrimarySSN", "PrimaryDOB", "PrimaryGenderID", "PrimaryEthnicityID", "PrimaryNativeLanguageID",
+        "PrimaryHomePhone", "SecondaryRelationshipID", "SecondaryFirstName", "SecondaryLastName", "SecondarySSN", "SecondaryDOB",
+        "SecondaryGenderID", "SecondaryEthnicityID", "SecondaryNativeLanguageID", "SecondaryHomePhone", "Address1", "Address2", "City",
+        "State", "ZipCode", "MailAddress1", "MailAddress2", "MailCity", "MailState", "MailZipCode", "PrimaryEmailAddress",
+        "SecondaryEmailAddress", "FIPSCountyID", "WaiveFee", "Spanish", "SingleParent", "CaseNumber", "PID", "FoodProgramCaseNumber",
+        "CalWORKsID", "FDPIRID", "KINGAPID", "PaymentPlanDate", "DivisionID", "SSNConsent", "Certified", "FamilyFeeSchedule",
+        "CashAidTermDate", "IneligibilityDate", "Stage1Date", "Stage2Date", "Stage3Date", "DiversionDate", "Stage1Stop", "Stage2Stop",
+        "Stage3Stop", "OnAid", "NoLongerOnAid", "TwoParent", "TerminationReasonID", "Paperless", "SecondaryAddSMS", "PrimaryAddSMS",
+        "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."FamilyUniqueID") t."FamilyUniqueID", t."FirstServedDate", t."CertStartDate", t."CertStopDate", t."TermDate",
+        nullif(t."PrimaryRelationshipID", 0), t."PrimaryFirstName", t."PrimaryLastName", t."PrimarySSN", t."PrimaryDOB", t."PrimaryGenderID",
+        nullif(t."PrimaryEthnicityID", 0), nullif(t."PrimaryNativeLanguageID", 0), t."PrimaryHomePhone", nullif(t."SecondaryRelationshipID", 0),
+        t."SecondaryFirstName", t."SecondaryLastName", t."SecondarySSN", t."SecondaryDOB", t."SecondaryGenderID", nullif(t."SecondaryEthnicityID", 0),
+        nullif(t."SecondaryNativeLanguageID", 0), t."SecondaryHomePhone", t."Address1", t."Address2", t."City", t."State", t."ZipCode",
+        t."MailAddress1", t."MailAddress2", t."MailCity", t."MailState", t."MailZipCode", t."PrimaryEmailAddress", t."SecondaryEmailAddress",
+        nullif(t."FIPSCountyID", 0), t."WaiveFee", t."Spanish", t."SingleParent", t."CaseNumber", t."PID", t."FoodProgramCaseNumber",
+        t."CalWORKsID", t."FDPIRID", t."KINGAPID", t."PaymentPlanDate", t."DivisionID", t."SSNConsent", t."Certified", t."FamilyFeeSchedule",
+        t."CashAidTermDate", t."IneligibilityDate", t."Stage1Date", t."Stage2Date", t."Stage3Date", t."DiversionDate", t."Stage1Stop",
+        t."Stage2Stop", t."Stage3Stop", coalesce(t."OnAid", false), coalesce(t."NoLongerOnAid", false), coalesce(t."TwoParent", false),
+        nullif(t."TerminationReasonID", 0), false, false, false, "criUserID", localtimestamp
+    FROM "timpFamily" t
+    WHERE NOT EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."FamilyUniqueID" = t."FamilyUniqueID")
+    ORDER BY t."FamilyUniqueID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+
+    INSERT INTO "tlnkFamilyEligibility" ("FamilyID", "EligibilityID", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."EligibilityID", "criUserID", localtimestamp
+        FROM "timpFamilyEligibility" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    INSERT INTO "tlnkFamilyNeedStatus" ("FamilyID", "NeedStatusID", "FamilyMemberID", "StartDate", "StopDate", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."NeedStatusID",
+               coalesce((SELECT m."FamilyMemberID" FROM "tlkpFamilyMember" m WHERE m."FamilyMemberCode" = trim(t."FamilyMemberID") LIMIT 1),
+                        CASE WHEN trim(t."FamilyMemberID") ~ '^\d+$' THEN trim(t."FamilyMemberID")::smallint END),
+               t."StartDate", t."StopDate", "criUserID", localtimestamp
+        FROM "timpFamilyNeedStatus" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID" WHERE t."NeedStatusID" <> 0;
+    WITH h AS (
+        INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size",
+            "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian", "EntryUserID", "EntryDate")
+        SELECT DISTINCT f."FamilyID", 0, coalesce(t."EffectiveDate", localtimestamp::date), t."FamilyFeeEffectiveDate", t."Size", 0, false, false, true, "criUserID", localtimestamp
+        FROM "timpFamilyIncome" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+        RETURNING "IncomeFeeID", "FamilyID", "EffectiveDate", "FamilyFeeEffectiveDate", "Size")
+    INSERT INTO "tlnkFamilyIncome" ("IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberID", "FamilyMemberName")
+        SELECT h."IncomeFeeID", t."IncomeSourceID", coalesce(t."IncomeAmount", 0), t."FamilyMemberID", t."FamilyMemberName"
+        FROM "timpFamilyIncome" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+        JOIN h ON h."FamilyID" = f."FamilyID" AND h."EffectiveDate" = coalesce(t."EffectiveDate", localtimestamp::date)
+             AND h."FamilyFeeEffectiveDate" IS NOT DISTINCT FROM t."FamilyFeeEffectiveDate" AND h."Size" IS NOT DISTINCT FROM t."Size"
+        WHERE coalesce(t."IncomeSourceID", 0) <> 0;
+    INSERT INTO "tlnkFamilyNotes" ("FamilyID", "NotesDate", "Notes", "FamilyNoteTypeID", "Viewed", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."NotesDate", t."Notes",
+               (SELECT nt."FamilyNoteTypeID" FROM "tlkpFamilyNoteType" nt ORDER BY nt."FamilyNoteTypeCode" = '01' DESC, nt."FamilyNoteTypeID" LIMIT 1),
+               false, "criUserID", localtimestamp
+        FROM "timpFamilyNotes" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    INSERT INTO "tlnkFamilySpecialist" ("FamilyID", "SpecialistID", "PrimarySpecialist", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."SpecialistID", t."Primary", "criUserID", localtimestamp
+        FROM "timpFamilySpecialist" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpChild"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblChild" ("FamilyID", "ChildUniqueIdentifier", "CaseNumber", "FirstName", "LastName", "BirthDate", "GenderID", "EthnicityID",
+        "NativeLanguageID", "ConcurrentCare", "FirstEnrolled", "TermDate", "SSN", "FosterChild", "Exclude9600", "DefaultProgramID",
+        "TerminationReasonID", "LOA", "GuardianChild", "CD9608OnFile", "ExcludeFromFoodProgram", "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."ChildUniqueID") f."FamilyID", t."ChildUniqueID", t."CaseNumber", t."FirstName", t."LastName", t."BirthDate", t."GenderID",
+        nullif(t."EthnicityID", 0), nullif(t."NativeLanguageID", 0), t."ConcurrentCare", t."FirstEnrolled", t."TermDate", t."SSN", t."FosterChild",
+        t."Exclude9600", CASE WHEN trim(t."DefaultProgramID") ~ '^\d+$' THEN trim(t."DefaultProgramID")::integer END, nullif(t."TerminationReasonID", 0),
+        false, coalesce(t."LivesWithGuardian", false), false, false, "criUserID", localtimestamp
+    FROM "timpChild" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+    WHERE NOT EXISTS (SELECT 1 FROM "tblChild" c WHERE c."ChildUniqueIdentifier" = t."ChildUniqueID")
+    ORDER BY t."ChildUniqueID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
 RESET check_function_bodies;

@@ -1252,7 +1252,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                                 Dim Prop As PropertyInfo = importFamily.GetType().GetProperty(Columns(i))
                                 If i = 6 Or i = 15 Then 'relationshipId
                                     Dim relId = FamilyRepository.RelationshipIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
-                                    Prop.SetValue(importFamily, If(relId = Nothing, 0, relId), Nothing)
+                                    Prop.SetValue(importFamily, If(relId = Nothing, CByte(0), relId), Nothing)
                                 ElseIf i = 13 Or i = 22 Then 'native language
                                     Dim langId As Integer
                                     langId = FamilyRepository.nativeLangIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
@@ -1260,7 +1260,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                                 ElseIf i = 12 Or i = 21 Then ' ethnicity
                                     Dim eth As Byte
                                     eth = FamilyRepository.EthnicityIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
-                                    Prop.SetValue(importFamily, If(eth = Nothing, 0, eth), Nothing)
+                                    Prop.SetValue(importFamily, If(eth = Nothing, CByte(0), eth), Nothing)
                                 ElseIf i = 36 Then 'CountyID
                                     Dim cnty As Integer
                                     cnty = FamilyRepository.CountyIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
@@ -1477,7 +1477,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                                 If i = 8 Then 'ethnicity
                                     Dim eth As Byte
                                     eth = FamilyRepository.EthnicityIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
-                                    Prop.SetValue(importChild, If(eth = Nothing, 0, eth), Nothing)
+                                    Prop.SetValue(importChild, If(eth = Nothing, CByte(0), eth), Nothing)
                                 ElseIf i = 9 Then 'native language
                                     Dim langId As Integer
                                     langId = FamilyRepository.nativeLangIDFromCode(csvData(i).Replace(ControlChars.Quote, ""))
