@@ -221,6 +221,34 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain(text, Site.GetPage(noaPath & "RequeryNOATemplates?FamilyID=" & id & "&NOATypeID=5&EffectiveDate=03/15/2025&InitialApproval=false" & flags.Replace("Denied=false", "Denied=true")))
     End Sub
 
+    ''' <summary>A child's emergency contact that is its family's primary parent (row -2): the phones saved on it are the
+    ''' parent's on the family record.</summary>
+    <Fact>
+    Public Sub ParentEmergencyContactPhonesAreSavedOnTheFamily()
+        Dim data As New AttendanceFeeData()
+        Sql("INSERT INTO ""tlkpRelationship"" (""Relationship"", ""RelationshipCode"") SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM ""tlkpRelationship"");
+             UPDATE ""tblFamily"" SET ""PrimaryRelationshipID"" = (SELECT min(""RelationshipID"") FROM ""tlkpRelationship"") WHERE ""FamilyID"" = " & data.FamilyID)
+        Site.Post("/CaseManagement/ChildEmergencyContact/Update/-2?parentId=" & data.ChildID, "HomePhoneNumber", "(555) 111-2222", "CellPhoneNumber", "5553334444", "PhoneNumber", "5556667777", "Extension", "12")
+        Assert.Equal("5551112222 5553334444 5556667777 12", Sql("SELECT concat_ws(' ', ""PrimaryHomePhone"", ""PrimaryCellPhone"", ""PrimaryWorkPhone"", ""PrimaryWorkPhoneExtension"") FROM ""tblFamily"" WHERE ""FamilyID"" = " & data.FamilyID))
+    End Sub
+
+    ''' <summary>A child's schedule checked against its family's need (Schedule/ValidateByFamilyNeed, on the schedule's
+    ''' working copy): care on a day no need schedule covers, and care starting before the need hours, are reported.</summary>
+    <Fact>
+    Public Sub ScheduleOutsideTheFamilysNeedIsReported()
+        Dim data As New AttendanceFeeData()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING")
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Working', 'W', false) RETURNING ""NeedStatusID""").ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & data.FamilyID, "FamilyID", data.FamilyID.ToString(), "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1",
+                  "ServiceStartDate", "01/01/2025", "Name", "Work", "HasSchedule", "1", "EffectiveDate", "01/01/2025", "WeeklyHoursTotal", "32", "RowCount", "1", "Hours1", "8",
+                  "StartTime1", "09:00", "StopTime1", "17:00", "Monday1", "true", "Tuesday1", "true", "Wednesday1", "true", "Thursday1", "true")
+        Site.GetPage("/CaseManagement/Schedule/Enrollment/" & data.ScheduleID & "/0")
+        Dim result = Site.GetPage("/CaseManagement/Schedule/ValidateByFamilyNeed?ScheduleId=" & data.ScheduleID)
+        Assert.Contains("""isValid"":0", result)
+        Assert.Contains("Care on Monday from 08:00 to 13:00 is outside the family\u0027s need hours (09:00 to 17:00).", result)
+        Assert.Contains("Care on Friday falls on no day of the family\u0027s need schedules.", result)
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>

@@ -479,17 +479,17 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's
--- family's parents as contacts (ContactTypeID 1 primary, 2 secondary), with their phones.
+-- family's parents as contacts (ContactTypeID 1 primary, 2 secondary; ID -2 and -1, as FindFamilyContact reads them), with their phones.
 CREATE OR REPLACE FUNCTION "ChildEmergencyContact_lstContact"("criChildID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Name" text, "ContactTypeID" smallint, "ContactInfoTypeID" integer, "HomePhoneNumber" text,
     "HomePhoneAddSMS" smallint, "WorkPhoneNumber" text, "Extension" text, "WorkPhoneAddSMS" smallint, "CellPHoneNumber" text,
     "CellPhoneAddSMS" smallint)
 LANGUAGE sql STABLE AS $$
-    SELECT f."FamilyID", concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName"), 1::smallint, 1, f."PrimaryHomePhone", 0::smallint,
+    SELECT -2, concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName"), 1::smallint, 1, f."PrimaryHomePhone", 0::smallint,
            f."PrimaryWorkPhone", f."PrimaryWorkPhoneExtension", 0::smallint, f."PrimaryCellPhone", f."PrimaryAddSMS"::int::smallint
     FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID" WHERE c."ChildID" = "criChildID"
     UNION ALL
-    SELECT f."FamilyID", concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), 2::smallint, 1, f."SecondaryHomePhone", 0::smallint,
+    SELECT -1, concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), 2::smallint, 1, f."SecondaryHomePhone", 0::smallint,
            f."SecondaryWorkPhone", f."SecondaryWorkPhoneExtension", 0::smallint, f."SecondaryCellPhone", f."SecondaryAddSMS"::int::smallint
     FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     WHERE c."ChildID" = "criChildID" AND coalesce(f."SecondaryFirstName", f."SecondaryLastName") IS NOT NULL

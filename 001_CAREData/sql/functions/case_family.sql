@@ -1149,4 +1149,69 @@ BEGIN
     RETURN n;
 END
 $$;
+
+-- A child's emergency contact that is one of its family's parents (ChildEmergencyContact/Update of the rows -2, the
+-- primary parent, parent type 1, and -1, the secondary, 2): its phones are the parent's on the family record.
+CREATE OR REPLACE FUNCTION "UpdateFamilyEmergenecyContact"("criChildID" integer DEFAULT NULL, "criParenttypeID" integer DEFAULT NULL,
+    "criHomePhoneNumber" text DEFAULT NULL, "criCellPhoneNumber" text DEFAULT NULL, "criCellPhoneAddSMS" boolean DEFAULT NULL,
+    "criWorkPhoneNumber" text DEFAULT NULL, "criExtension" text DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    UPDATE "tblFamily" f SET
+        "PrimaryHomePhone" = CASE WHEN "criParenttypeID" = 1 THEN "criHomePhoneNumber" ELSE f."PrimaryHomePhone" END,
+        "PrimaryCellPhone" = CASE WHEN "criParenttypeID" = 1 THEN "criCellPhoneNumber" ELSE f."PrimaryCellPhone" END,
+        "PrimaryAddSMS" = CASE WHEN "criParenttypeID" = 1 THEN coalesce("criCellPhoneAddSMS", f."PrimaryAddSMS") ELSE f."PrimaryAddSMS" END,
+        "PrimaryWorkPhone" = CASE WHEN "criParenttypeID" = 1 THEN "criWorkPhoneNumber" ELSE f."PrimaryWorkPhone" END,
+        "PrimaryWorkPhoneExtension" = CASE WHEN "criParenttypeID" = 1 THEN "criExtension" ELSE f."PrimaryWorkPhoneExtension" END,
+        "SecondaryHomePhone" = CASE WHEN "criParenttypeID" = 2 THEN "criHomePhoneNumber" ELSE f."SecondaryHomePhone" END,
+        "SecondaryCellPhone" = CASE WHEN "criParenttypeID" = 2 THEN "criCellPhoneNumber" ELSE f."SecondaryCellPhone" END,
+        "SecondaryAddSMS" = CASE WHEN "criParenttypeID" = 2 THEN coalesce("criCellPhoneAddSMS", f."SecondaryAddSMS") ELSE f."SecondaryAddSMS" END,
+        "SecondaryWorkPhone" = CASE WHEN "criParenttypeID" = 2 THEN "criWorkPhoneNumber" ELSE f."SecondaryWorkPhone" END,
+        "SecondaryWorkPhoneExtension" = CASE WHEN "criParenttypeID" = 2 THEN "criExtension" ELSE f."SecondaryWorkPhoneExtension" END
+    FROM "tblChild" c WHERE c."ChildID" = "criChildID" AND f."FamilyID" = c."FamilyID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- A child's schedule against its family's need (Schedule/ValidateByFamilyNeed): for each day of care on the
+-- schedule's lines (its working copy, tmpScheduleDetail, when criTemp is 1), a message when none of the family's
+-- need schedules in force on the schedule's start (each need's latest schedule then) covers that day, or when the
+-- care starts before or stops after the need hours of that day (travel time added). No rows: the need covers it.
+CREATE OR REPLACE FUNCTION "Schedule_FamilyNeedScheduleComparison"("criScheduleID" integer DEFAULT NULL, "criTemp" integer DEFAULT 1)
+RETURNS SETOF text
+LANGUAGE sql STABLE AS $$
+    WITH s AS (SELECT sc."ScheduleID", c."FamilyID", coalesce(sc."StartDate", current_date) AS on_date
+               FROM "tblSchedule" sc JOIN "tblChild" c ON c."ChildID" = sc."ChildID" WHERE sc."ScheduleID" = "criScheduleID"),
+    care AS (
+        SELECT d."DayID", d.start, d.stop FROM (
+            SELECT dd."DayID", t."StartTime"::time AS start, t."StopTime"::time AS stop FROM "tmpScheduleDetail" t
+            JOIN "tmpScheduleDetailDay" dd ON dd."ScheduleDetailID" = t."ScheduleDetailID"
+            WHERE t."ScheduleID" = "criScheduleID" AND coalesce("criTemp", 1) = 1 AND NOT t."Variable"
+            UNION ALL
+            SELECT dd."DayID", t."StartTime"::time, t."StopTime"::time FROM "tblScheduleDetail" t
+            JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = t."ScheduleDetailID"
+            WHERE t."ScheduleID" = "criScheduleID" AND coalesce("criTemp", 1) <> 1 AND NOT t."Variable") d),
+    need AS (
+        SELECT x.day, min(x.start) AS start, max(x.stop) AS stop FROM (
+            SELECT day, l."StartTime"::time - make_interval(mins => coalesce(l."StartTravelTimeMinutes", 0)::int) AS start,
+                   l."StopTime"::time + make_interval(mins => coalesce(l."EndTravelTimeMinutes", 0)::int) AS stop
+            FROM s JOIN "tblFamilyServiceNeed" n ON n."FamilyID" = s."FamilyID"
+                AND coalesce(n."ServiceStartDate", '-infinity') <= s.on_date AND coalesce(n."ServiceStopDate", 'infinity') >= s.on_date
+            JOIN LATERAL (SELECT ns."FamilyServiceNeedScheduleID" FROM "tblFamilyServiceNeedSchedule" ns
+                          WHERE ns."FamilyServiceNeedID" = n."FamilyServiceNeedID" AND coalesce(ns."EffectiveDate", '-infinity') <= s.on_date
+                          ORDER BY ns."EffectiveDate" DESC NULLS LAST LIMIT 1) ns ON true
+            JOIN "tblFamilyServiceNeedScheduleDetail" l ON l."FamilyServiceNeedScheduleID" = ns."FamilyServiceNeedScheduleID"
+            CROSS JOIN LATERAL unnest(ARRAY[1, 2, 3, 4, 5, 6, 7], ARRAY[l."Sunday", l."Monday", l."Tuesday", l."Wednesday", l."Thursday", l."Friday", l."Saturday"]) AS w(day, covered)
+            WHERE w.covered OR l."Variable") x
+        GROUP BY x.day)
+    SELECT CASE WHEN need.day IS NULL THEN 'Care on ' || dn || ' falls on no day of the family''s need schedules.'
+                ELSE 'Care on ' || dn || ' from ' || to_char(care.start, 'HH24:MI') || ' to ' || to_char(care.stop, 'HH24:MI')
+                     || ' is outside the family''s need hours (' || to_char(need.start, 'HH24:MI') || ' to ' || to_char(need.stop, 'HH24:MI') || ').' END
+    FROM care LEFT JOIN need ON need.day = care."DayID"
+    CROSS JOIN LATERAL (SELECT (ARRAY['Sunday', 'Monday', 'Tuesday', 'Wednesday', 'Thursday', 'Friday', 'Saturday'])[care."DayID"] AS dn) d
+    WHERE need.day IS NULL OR care.start < need.start OR care.stop > need.stop
+    ORDER BY care."DayID", care.start
+$$;
 RESET check_function_bodies;
