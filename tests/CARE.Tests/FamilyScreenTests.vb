@@ -249,6 +249,39 @@ Public Class FamilyScreenTests
         Assert.Contains("Care on Friday falls on no day of the family\u0027s need schedules.", result)
     End Sub
 
+    ''' <summary>The case file's print tabs post the family's ID to their reports; the employer lookup finds an employer.</summary>
+    <Fact>
+    Public Sub CaseFilePrintTabsAndEmployerLookupServeTheFamily()
+        Dim id = AddFamily("Print" & TestData.UniqueText())
+        For Each printTab In {"NineDataElements|NineDataElementsReport/DisplayReport", "FoodProgramApplication|FoodProgramApplicationReport/DisplayReport",
+                         "PersonalRights|PersonalRightsReport/DisplayReport", "Enrollment|NonSubsidizedEnrollmentReport/DisplayReport", "MELRATIA9600|MELRATIA9600Report/DisplayReport",
+                         "EssentialWorkerApplication|MELRATIA9600Report/DisplayReport_EssentialWorker", "MELRATIA9600Queue|MELRATIA9600Report/DisplayReport"}
+            Dim parts = printTab.Split("|"c), page = Site.GetPage("/CaseManagement/Family/" & parts(0) & "/" & id)
+            Assert.Contains("action=""/Reports/" & parts(1) & """", page)
+            Assert.Contains("name=""FamilyID"" type=""hidden"" value=""" & id & """", page)
+        Next
+        Dim employer = "Employer" & TestData.UniqueText()
+        Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('" & employer & "')")
+        Assert.Contains("<td>" & employer & "</td>", Site.GetPage("/CaseManagement/Family/SearchEmployer?EmployerName=" & employer))
+    End Sub
+
+    ''' <summary>A service need copied from its copy form: the old need stops on the date given, the new one starts with its
+    ''' week schedule line.</summary>
+    <Fact>
+    Public Sub ServiceNeedIsCopiedWithItsNewSchedule()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING")
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
+        Dim id = AddFamily("Copy" & TestData.UniqueText()).ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Old job")
+        Dim old = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Contains("name=""FamilyNeedID"" type=""hidden"" value=""" & old & """", Site.GetPage("/CaseManagement/FamilyServiceNeed/CopyNeed/" & old & "?parentId=" & id))
+        Site.Post("/CaseManagement/FamilyServiceNeed/CopySchedule", "FamilyID", id, "FamilyNeedID", old, "Employment", "1", "OldStopDate", "06/30/2026", "FamilyNeedStatusID", need,
+                  "FamilyMemberID", "1", "ServiceStartDate", "07/01/2026", "Name", "New job", "EffectiveDate", "07/01/2026", "WeeklyHoursTotalCopy", "20", "Memo", "copied",
+                  "RowCnt", "1", "Hours_1", "4", "StartTime_1", "09:00", "StopTime_1", "13:00", "Monday_1", "true")
+        Assert.Equal("Old job 2026-06-30|New job 20.0000 4.0000 t", Sql("SELECT string_agg(concat_ws(' ', n.""Name"", n.""StopDate""::date, s.""WeeklyHours"", d.""Hours"", d.""Monday""), '|' ORDER BY n.""FamilyServiceNeedID"")
+            FROM ""tblFamilyServiceNeed"" n LEFT JOIN ""tblFamilyServiceNeedSchedule"" s USING (""FamilyServiceNeedID"") LEFT JOIN ""tblFamilyServiceNeedScheduleDetail"" d USING (""FamilyServiceNeedScheduleID"") WHERE n.""FamilyID"" = " & id))
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>

@@ -385,7 +385,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ' failure further down leaves the old need with that stop date.
                 Dim strFamilyNeedID = form("FamilyNeedID")
                 Dim OldNeed = FamilyServiceNeedRepository.Find(strFamilyNeedID)
-                OldNeed.StopDate = DefaultIfEmpty(form("OldStopDate"), Nothing)
+                OldNeed.StopDate = DefaultIfEmpty(FixDataType(form("OldStopDate"), SqlDbType.DateTime), Nothing)
                 FamilyServiceNeedRepository.Update(OldNeed)
                 ' The status posted as FamilyNeedStatusID replaces the one bound from
                 ' NeedStatusID.

@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<p class="error"><%= Html.Encode(ViewData("ErrorSummary")) %></p>

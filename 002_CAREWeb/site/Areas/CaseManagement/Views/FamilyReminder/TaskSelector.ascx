@@ -1,0 +1,2 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<% Html.RenderPartial("_Selector", Nothing, New ViewDataDictionary(ViewData) From {{"SelectorAction", Url.Action("UpdateTasks", New With {.familyID = ViewData("FamilyID"), .familyReminderID = ViewData("FamilyReminderID")})}, {"SelectorField", "assigned_tasks"}, {"Assigned", ViewData("AssignedTasks")}, {"Unassigned", ViewData("UnassignedTasks")}}) %>
