@@ -765,4 +765,453 @@ LANGUAGE sql AS $$
     FROM (SELECT NULL) x LEFT JOIN "tlnkProviderLog" l ON l."ProviderLogID" = "criProviderLogID"
     RETURNING "FamilyNotesID"
 $$;
+
+-- The NOA template that an income record's notice takes when none is chosen (FamilyIncomeFeeHistory/GenerateNOA,
+-- the child program and schedule screens): the first of the templates NOATemplateList offers the family.
+CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criNOACategoryCode" text DEFAULT NULL)
+RETURNS smallint
+LANGUAGE sql STABLE AS $$
+    SELECT t."NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") t LIMIT 1
+$$;
+
+-- An income record's fee line: its subsidy income total (from its income lines), size and the fee bracket that total
+-- reaches in the family's schedule on its fee date (none when it reaches no bracket).
+CREATE OR REPLACE FUNCTION "cf_IncomeFeeBracket"("criIncomeFeeID" integer)
+RETURNS TABLE ("FamilyID" integer, "EffectiveDate" timestamp, "IncomeTotal" numeric, "Size" smallint, "WaiveFee" boolean,
+    "FTFee" numeric, "PTFee" numeric, "Percentile" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT h."FamilyID", h."EffectiveDate", t."IncomeTotal", h."Size", h."WaiveFee", fee."FTFee", fee."PTFee", fee."Percentile"
+    FROM "tblFamilyIncomeFeeHistory" h
+    CROSS JOIN LATERAL "sfrmFamilyIncomeFee_IncomeTotal"(h."IncomeFeeID") t
+    LEFT JOIN LATERAL "spGetFamilyFee"(h."FamilyID", coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate"), h."Size", t."IncomeTotal",
+        (SELECT g."FamilyFeeDescriptionID" FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"(h."FamilyID", coalesce(h."FamilyFeeEffectiveDate", h."EffectiveDate")) g)) fee ON true
+    WHERE h."IncomeFeeID" = "criIncomeFeeID"
+$$;
+
+-- Whether an income record's income reaches the MaxStateMedianFamilyIncomePercentage option's percentile of the state
+-- median income (FamilyIncomeFeeHistory/CheckIncomeExceedsMaxPercent): the bracket its income total reaches carries
+-- that percentile or a higher one. A row (its family, the option as a fraction) when it does; none when it does not
+-- or the option is unset.
+CREATE OR REPLACE FUNCTION "FamilyIncomeExceedsMaxPercent"("criIncomeFeeID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyID" integer, "MaxPercentage" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT b."FamilyID", m.pct / 100
+    FROM "cf_IncomeFeeBracket"("criIncomeFeeID") b,
+         (SELECT nullif(regexp_replace(coalesce((SELECT o."criValue" FROM "spGetSetupOption"('MaxStateMedianFamilyIncomePercentage') o), ''), '[^0-9.]', '', 'g'), '')::numeric AS pct) m
+    WHERE m.pct > 0 AND b."Percentile" >= m.pct
+$$;
+
+-- The income codes of a family's notice (FamilyIncomeFeeHistoryRepository.ReplaceIncomeCodes): the income total,
+-- full-time and part-time fee and size of the income record in effect on the notice's date, and of the one before it.
+-- (The family ID comes as a bigint, a Long where the command is made.)
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOAEdit_IncomeChange"("criFamilyID" bigint DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("CurrentIncomeTotal" numeric, "PriorIncomeTotal" numeric, "CurrentFullTimeFee" numeric, "PriorFullTimeFee" numeric,
+    "CurrentPartTimeFee" numeric, "PriorPartTimeFee" numeric, "CurrentSize" smallint, "PriorSize" smallint)
+LANGUAGE sql STABLE AS $$
+    WITH r AS (
+        SELECT b.*, row_number() OVER (ORDER BY h."EffectiveDate" DESC, h."IncomeFeeID" DESC) AS n
+        FROM "tblFamilyIncomeFeeHistory" h CROSS JOIN LATERAL "cf_IncomeFeeBracket"(h."IncomeFeeID") b
+        WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" <= coalesce("criEffectiveDate", localtimestamp))
+    SELECT c."IncomeTotal", p."IncomeTotal",
+           CASE WHEN c."WaiveFee" THEN 0 ELSE coalesce(c."FTFee", 0) END, CASE WHEN p."WaiveFee" THEN 0 ELSE p."FTFee" END,
+           CASE WHEN c."WaiveFee" THEN 0 ELSE coalesce(c."PTFee", 0) END, CASE WHEN p."WaiveFee" THEN 0 ELSE p."PTFee" END,
+           c."Size", p."Size"
+    FROM r c LEFT JOIN r p ON p.n = 2 WHERE c.n = 1
+$$;
+
+-- The templates a notice may copy its text from (FamilyNOA/RequeryNOATemplates): those of the notice's type and
+-- language that serve one of the notice's checked actions (all of the type when none is checked), of no program or
+-- of the notice's program (else of a program one of the family's children is scheduled in on the date).
+CREATE OR REPLACE FUNCTION "CopyNOATemplate"("criNOATypeID" integer DEFAULT NULL, "criDetermination" boolean DEFAULT false,
+    "criInitialApproval" boolean DEFAULT false, "criChange" boolean DEFAULT false, "criRecertification" boolean DEFAULT false,
+    "criDenied" boolean DEFAULT false, "criTerminated" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false,
+    "criDelinquentFee" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false,
+    "criReqRcpt" boolean DEFAULT false, "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false,
+    "criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
+    "criSpanish" boolean DEFAULT false, "criLanguage" integer DEFAULT NULL)
+RETURNS TABLE ("NOATemplateID" smallint, "NOACategory" text, "TemplateType" text, "Spanish" boolean, "NOAText" text,
+    "ActionJustificationText" text)
+LANGUAGE sql STABLE AS $$
+    WITH cri(f) AS (SELECT ARRAY["criDetermination", "criInitialApproval", "criChange", "criRecertification", "criDenied",
+        "criTerminated", "criPaymentChange", "criDelinquentFee", "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist"])
+    SELECT t."NOATemplateID", c."NOACategory", t."TemplateType", t."Spanish", t."NOAText", t."ActionJustification"
+    FROM "tlkpNOATemplate" t LEFT JOIN "tlkpNOACategory" c ON c."NOACategoryID" = t."NOACategoryID", cri
+    WHERE t."NOATypeID" = "criNOATypeID" AND t."Spanish" = coalesce("criSpanish", false)
+      AND (NOT (true = ANY (cri.f)) OR EXISTS (SELECT 1 FROM unnest(cri.f, ARRAY[t."Determination", t."InitialApproval", t."Change",
+            t."Recertification", t."Denied", t."Terminated", t."PaymentChange", t."DelinquentFee", t."Referral", t."Ineligibility",
+            t."ReqRcpt", t."ReqChange", t."Checklist"]) x(asked, serves) WHERE x.asked AND x.serves))
+      AND (t."ProgramID" IS NULL OR t."ProgramID" = "criProgramID" OR ("criProgramID" IS NULL AND t."ProgramID" IN (
+            SELECT d."ProgramID" FROM "tblScheduleDetail" d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID"
+            JOIN "tblChild" ch ON ch."ChildID" = s."ChildID"
+            WHERE ch."FamilyID" = "criFamilyID"
+              AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", current_date)
+              AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date))))
+    ORDER BY t."TemplateType", t."NOATemplateID"
+$$;
+
+-- The children a notice lists (FamilyNOA/ChildrenSelector): the working rows made for it, each child with its
+-- provider and whether the notice includes it (kept on the notice, tlnkFamilyNOAChildProvider, or ticked here).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildProvider_ChildrenListing"("criUserID" integer DEFAULT NULL, "criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAChildProviderID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp,
+    "ProviderID" integer, "ProviderName" text, "IncludeOnNOA" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT t."FamilyNOAChildProviderID", t."ChildID", concat_ws(' ', c."FirstName", c."LastName"), c."BirthDate",
+           coalesce(t."ProviderID", k."ProviderID"), p."ProviderName", t."IncludeOnNOA" OR k."ChildID" IS NOT NULL
+    FROM "tmpFamilyNOAChildProvider" t
+    JOIN "tblChild" c ON c."ChildID" = t."ChildID"
+    LEFT JOIN LATERAL (SELECT x."ChildID", nullif(x."ProviderID", 0) AS "ProviderID" FROM "tlnkFamilyNOAChildProvider" x
+                       WHERE x."FamilyNOAID" = t."FamilyNOAID" AND x."ChildID" = t."ChildID" LIMIT 1) k ON true
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = coalesce(t."ProviderID", k."ProviderID")
+    WHERE t."FamilyNOAID" = "criFamilyNOAID"
+    ORDER BY c."BirthDate" NULLS LAST, t."FamilyNOAChildProviderID"
+$$;
+
+-- Saves the children ticked in the notice's working rows as the notice's children (with their providers, 0 for none).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildProvider_Save"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    DELETE FROM "tlnkFamilyNOAChildProvider" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildProvider" ("FamilyNOAID", "ChildID", "ProviderID")
+        SELECT "criFamilyNOAID", t."ChildID", coalesce(t."ProviderID", 0) FROM "tmpFamilyNOAChildProvider" t
+        WHERE t."FamilyNOAID" = "criFamilyNOAID" AND t."IncludeOnNOA";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The schedules a notice lists (FamilyNOA/ScheduleSelector): its working rows, the closed ones only when asked,
+-- each with the child, provider, dates and whether the notice includes it (kept on it or ticked here).
+CREATE OR REPLACE FUNCTION "FamilyNOAChildSchedule_ScheduleListing"("criUserID" integer DEFAULT NULL, "criFamilyNOAID" integer DEFAULT NULL,
+    "criIncludeClosedSchedules" boolean DEFAULT false)
+RETURNS TABLE ("FamilyNOAChildScheduleID" integer, "ScheduleID" integer, "ChildName" text, "ProviderName" text,
+    "StartDate" timestamp, "StopDate" timestamp, "IncludeOnNOA" boolean, "Type" text, "ActiveSchedule" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT t."FamilyNOAChildScheduleID", t."ScheduleID", concat_ws(' ', c."FirstName", c."LastName"), p."ProviderName",
+           s."StartDate", s."StopDate",
+           t."IncludeOnNOA" OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = t."FamilyNOAID" AND x."ScheduleID" = t."ScheduleID"),
+           CASE WHEN t."ActiveSchedule" THEN 'Active' ELSE 'Closed' END, t."ActiveSchedule"
+    FROM "tmpFamilyNOAChildSchedule" t
+    JOIN "tblSchedule" s ON s."ScheduleID" = t."ScheduleID"
+    LEFT JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    LEFT JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE t."FamilyNOAID" = "criFamilyNOAID" AND (t."ActiveSchedule" OR coalesce("criIncludeClosedSchedules", false))
+$$;
+
+-- Saves the schedules ticked in the notice's working rows as the notice's schedules.
+CREATE OR REPLACE FUNCTION "FamilyNOAChildSchedule_Save"("criFamilyNOAID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    DELETE FROM "tlnkFamilyNOAChildSchedule" WHERE "FamilyNOAID" = "criFamilyNOAID";
+    INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID")
+        SELECT DISTINCT "criFamilyNOAID", t."ScheduleID" FROM "tmpFamilyNOAChildSchedule" t
+        WHERE t."FamilyNOAID" = "criFamilyNOAID" AND t."IncludeOnNOA";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- A request for documentation (FamilyNOA/GenerateReminder_CaseNotesAtRequestForDoc) leaves a dated trace on the family:
+-- the documents it asks for, due on its effective date, as a reminder (FamilyReminder_…), a review date
+-- (FamilyReviewDate_…) or a general case note (FamilyNotes_…, dated the notice's date). Each returns the rows made.
+CREATE OR REPLACE FUNCTION "cf_RequestedDocuments"("criFamilyNOAID" integer) RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT 'Request for documentation: ' || coalesce(string_agg(r."RequiredDocument", ', ' ORDER BY r."RequiredDocument"), '')
+    FROM "tlnkFamilyNOARequiredDocument" d JOIN "tlkpRequiredDocument" r ON r."RequiredDocumentID" = d."RequiredDocumentID"
+    WHERE d."FamilyNOAID" = "criFamilyNOAID"
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyReminder_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyReminder" ("FamilyReminderID", "FamilyID", "SpecialistID", "DueDate", "Description", "ComplianceEntry", "EntryUserID", "EntryDate")
+        SELECT "spGetNextID"('FamilyReviewID'), a."FamilyID", a."SpecialistID", a."EffectiveDate", "cf_RequestedDocuments"(a."FamilyNOAID"), false,
+               a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyReviewDate_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyReviewDate" ("FamilyID", "SpecialistID", "ReviewDate", "ReviewMemo", "EntryUserID", "EntryDate")
+        SELECT a."FamilyID", a."SpecialistID", a."EffectiveDate", "cf_RequestedDocuments"(a."FamilyNOAID"), a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "FamilyNotes_RequestForDocumentation"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tlnkFamilyNotes" ("FamilyID", "NotesDate", "Notes", "FamilyNoteTypeID", "Viewed", "EntryUserID", "EntryDate")
+        SELECT a."FamilyID", a."NOADate", "cf_RequestedDocuments"(a."FamilyNOAID") || ', due ' || to_char(a."EffectiveDate", 'MM/DD/YYYY'),
+               (SELECT t."FamilyNoteTypeID" FROM "tlkpFamilyNoteType" t ORDER BY t."FamilyNoteTypeCode" = '01' DESC, t."FamilyNoteTypeID" LIMIT 1),
+               false, a."EntryUserID", localtimestamp
+        FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The hours text a notice copies (FamilyNOA/CopyScheduleMemoTextToHoursText): the memo of the schedule, in effect
+-- on the date, of the family's youngest child that has one.
+CREATE OR REPLACE FUNCTION "GetScheduleMemoForYoungestChildForFamilyNOA"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS text
+LANGUAGE sql STABLE AS $$
+    SELECT s."Memo" FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    WHERE c."FamilyID" = "criFamilyID" AND coalesce(s."Memo", '') <> ''
+      AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", current_date)
+      AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", current_date)
+    ORDER BY c."BirthDate" DESC NULLS LAST, s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC LIMIT 1
+$$;
+
+-- The children a notice's family has in care on the notice's effective date (a schedule in effect then): the TALREVAN
+-- ST111 form lists them (first name, last name).
+CREATE OR REPLACE FUNCTION "cf_NOAChildrenInCare"("criFamilyNOAID" integer)
+RETURNS TABLE ("ChildID" integer, "FirstName" text, "LastName" text, "ProviderID" integer, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (c."ChildID") c."ChildID", c."FirstName", c."LastName", s."ProviderID", c."BirthDate"
+    FROM "tlnkFamilyNOA" a JOIN "tblChild" c ON c."FamilyID" = a."FamilyID" JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+    WHERE a."FamilyNOAID" = "criFamilyNOAID"
+      AND coalesce(s."StartDate", '-infinity') <= a."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= a."EffectiveDate"
+    ORDER BY c."ChildID", s."StartDate" DESC NULLS LAST
+$$;
+
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_TALREVAN_ST111_Children"("criNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FirstName" text, "LastName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT k."FirstName", k."LastName" FROM "cf_NOAChildrenInCare"("criNOAID") k ORDER BY k."BirthDate" NULLS LAST, k."ChildID"
+$$;
+
+-- A termination form (TALREVAN or VALSATRO ST106) for a notice: made once, with its last day of service; the row's ID.
+CREATE OR REPLACE FUNCTION "cf_ST106Termination"(format text, noa integer, lastday timestamp) RETURNS integer
+LANGUAGE plpgsql AS $$
+DECLARE id integer;
+BEGIN
+    EXECUTE format('INSERT INTO %I ("FamilyNOAID", "LastDayOfService") VALUES ($1, $2) RETURNING "FamilyNOAST106TerminationID"',
+                   'tlnkFamilyNOA_' || format || '_ST106_Termination') INTO id USING noa, lastday;
+    RETURN id;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "sinsFamilyNOA_TALREVAN_ST106_Termination"("criFamilyNOAID" integer DEFAULT NULL,
+    "criLastDayOfService" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$ SELECT "cf_ST106Termination"('TALREVAN', "criFamilyNOAID", "criLastDayOfService") $$;
+
+CREATE OR REPLACE FUNCTION "sinsFamilyNOA_VALSATRO_ST106_Termination"("criFamilyNOAID" integer DEFAULT NULL,
+    "criLastDayOfService" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS integer LANGUAGE sql AS $$ SELECT "cf_ST106Termination"('VALSATRO', "criFamilyNOAID", "criLastDayOfService") $$;
+
+-- The children of a VALSATRO ST106 or ST112 form (form 'ST106' or 'ST112') with their days and hours of care: the
+-- children in care on the notice's effective date get their line the first time the form lists them.
+CREATE OR REPLACE FUNCTION "cf_VALSATROChildren"(form text, noa integer)
+RETURNS TABLE ("LineID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE plpgsql AS $$
+DECLARE
+    tbl text := 'tlnkFamilyNOA_VALSATRO_' || form || '_Child';
+    idcol text := 'FamilyNOA' || form || 'ChildID';
+BEGIN
+    EXECUTE format('INSERT INTO %1$I ("FamilyNOAID", "ChildID", "ProviderID") SELECT $1, k."ChildID", k."ProviderID" FROM "cf_NOAChildrenInCare"($1) k
+                    WHERE NOT EXISTS (SELECT 1 FROM %1$I x WHERE x."FamilyNOAID" = $1 AND x."ChildID" = k."ChildID")', tbl) USING noa;
+    RETURN QUERY EXECUTE format('SELECT x.%2$I, x."ChildID", concat_ws('' '', c."FirstName", c."LastName"), x."ProviderID", coalesce(p."ProviderName", ''''),
+                    x."DaysOfCare", x."HoursOfCare" FROM %1$I x JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+                    LEFT JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID" WHERE x."FamilyNOAID" = $1 ORDER BY c."BirthDate" NULLS LAST, x.%2$I', tbl, idcol) USING noa;
+END
+$$;
+
+-- A line's days and hours of care, as the form posts them.
+CREATE OR REPLACE FUNCTION "cf_VALSATROChildUpdate"(form text, line integer, days text, hours text) RETURNS void
+LANGUAGE plpgsql AS $$
+BEGIN
+    EXECUTE format('UPDATE %I SET "DaysOfCare" = $2, "HoursOfCare" = $3 WHERE %I = $1', 'tlnkFamilyNOA_VALSATRO_' || form || '_Child',
+                   'FamilyNOA' || form || 'ChildID') USING line, days, hours;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOA_VALSATRO_ST106_Child"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAST106ChildID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE sql AS $$ SELECT * FROM "cf_VALSATROChildren"('ST106', "criFamilyNOAID") $$;
+
+CREATE OR REPLACE FUNCTION "sfrmFamilyNOA_VALSATRO_ST112_Child"("criFamilyNOAID" integer DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAST112ChildID" integer, "ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text,
+    "DaysOfCare" text, "HoursOfCare" text)
+LANGUAGE sql AS $$ SELECT * FROM "cf_VALSATROChildren"('ST112', "criFamilyNOAID") $$;
+
+CREATE OR REPLACE FUNCTION "supdFamilyNOA_VALSATRO_ST106_Child"("criFamilyNOAST106ChildID" integer DEFAULT NULL,
+    "criDaysOfCare" text DEFAULT NULL, "criHoursOfCare" text DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST106', "criFamilyNOAST106ChildID", "criDaysOfCare", "criHoursOfCare") $$;
+
+CREATE OR REPLACE FUNCTION "supdFamilyNOA_VALSATRO_ST112_Child"("criFamilyNOAST112ChildID" integer DEFAULT NULL,
+    "criDaysOfCare" text DEFAULT NULL, "criHoursOfCare" text DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST112', "criFamilyNOAST112ChildID", "criDaysOfCare", "criHoursOfCare") $$;
+
+-- The CARE records import (Home/UpdateImportCARERecords) stages a file's lines in the timp* tables, then moves them:
+-- DeleteImportTables empties the stage; ImportTmpFamily adds each staged family not yet imported (its FamilyUniqueID
+-- not on a family), in its staged division, with its eligibilities, need statuses, income records (one a size and
+-- date, with its lines), notes and specialists; ImportTmpChild adds each staged child not yet imported to its family.
+CREATE OR REPLACE FUNCTION "DeleteImportTables"() RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE t text;
+BEGIN
+    FOR t IN SELECT table_name FROM information_schema.tables WHERE table_schema = current_schema() AND table_name LIKE 'timp%' LOOP
+        EXECUTE format('DELETE FROM %I', t);
+    END LOOP;
+    RETURN 0;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpFamily"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblFamily" ("FamilyUniqueID", "FirstServedDate", "CertStartDate", "CertStopDate", "TermDate", "PrimaryRelationshipID",
+        "PrimaryFirstName", "PrimaryLastName", "PrimarySSN", "PrimaryDOB", "PrimaryGenderID", "PrimaryEthnicityID", "PrimaryNativeLanguageID",
+        "PrimaryHomePhone", "SecondaryRelationshipID", "SecondaryFirstName", "SecondaryLastName", "SecondarySSN", "SecondaryDOB",
+        "SecondaryGenderID", "SecondaryEthnicityID", "SecondaryNativeLanguageID", "SecondaryHomePhone", "Address1", "Address2", "City",
+        "State", "ZipCode", "MailAddress1", "MailAddress2", "MailCity", "MailState", "MailZipCode", "PrimaryEmailAddress",
+        "SecondaryEmailAddress", "FIPSCountyID", "WaiveFee", "Spanish", "SingleParent", "CaseNumber", "PID", "FoodProgramCaseNumber",
+        "CalWORKsID", "FDPIRID", "KINGAPID", "PaymentPlanDate", "DivisionID", "SSNConsent", "Certified", "FamilyFeeSchedule",
+        "CashAidTermDate", "IneligibilityDate", "Stage1Date", "Stage2Date", "Stage3Date", "DiversionDate", "Stage1Stop", "Stage2Stop",
+        "Stage3Stop", "OnAid", "NoLongerOnAid", "TwoParent", "TerminationReasonID", "Paperless", "SecondaryAddSMS", "PrimaryAddSMS",
+        "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."FamilyUniqueID") t."FamilyUniqueID", t."FirstServedDate", t."CertStartDate", t."CertStopDate", t."TermDate",
+        nullif(t."PrimaryRelationshipID", 0), t."PrimaryFirstName", t."PrimaryLastName", t."PrimarySSN", t."PrimaryDOB", t."PrimaryGenderID",
+        nullif(t."PrimaryEthnicityID", 0), nullif(t."PrimaryNativeLanguageID", 0), t."PrimaryHomePhone", nullif(t."SecondaryRelationshipID", 0),
+        t."SecondaryFirstName", t."SecondaryLastName", t."SecondarySSN", t."SecondaryDOB", t."SecondaryGenderID", nullif(t."SecondaryEthnicityID", 0),
+        nullif(t."SecondaryNativeLanguageID", 0), t."SecondaryHomePhone", t."Address1", t."Address2", t."City", t."State", t."ZipCode",
+        t."MailAddress1", t."MailAddress2", t."MailCity", t."MailState", t."MailZipCode", t."PrimaryEmailAddress", t."SecondaryEmailAddress",
+        nullif(t."FIPSCountyID", 0), t."WaiveFee", t."Spanish", t."SingleParent", t."CaseNumber", t."PID", t."FoodProgramCaseNumber",
+        t."CalWORKsID", t."FDPIRID", t."KINGAPID", t."PaymentPlanDate", t."DivisionID", t."SSNConsent", t."Certified", t."FamilyFeeSchedule",
+        t."CashAidTermDate", t."IneligibilityDate", t."Stage1Date", t."Stage2Date", t."Stage3Date", t."DiversionDate", t."Stage1Stop",
+        t."Stage2Stop", t."Stage3Stop", coalesce(t."OnAid", false), coalesce(t."NoLongerOnAid", false), coalesce(t."TwoParent", false),
+        nullif(t."TerminationReasonID", 0), false, false, false, "criUserID", localtimestamp
+    FROM "timpFamily" t
+    WHERE NOT EXISTS (SELECT 1 FROM "tblFamily" f WHERE f."FamilyUniqueID" = t."FamilyUniqueID")
+    ORDER BY t."FamilyUniqueID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+
+    INSERT INTO "tlnkFamilyEligibility" ("FamilyID", "EligibilityID", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."EligibilityID", "criUserID", localtimestamp
+        FROM "timpFamilyEligibility" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    INSERT INTO "tlnkFamilyNeedStatus" ("FamilyID", "NeedStatusID", "FamilyMemberID", "StartDate", "StopDate", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."NeedStatusID",
+               coalesce((SELECT m."FamilyMemberID" FROM "tlkpFamilyMember" m WHERE m."FamilyMemberCode" = trim(t."FamilyMemberID") LIMIT 1),
+                        CASE WHEN trim(t."FamilyMemberID") ~ '^\d+$' THEN trim(t."FamilyMemberID")::smallint END),
+               t."StartDate", t."StopDate", "criUserID", localtimestamp
+        FROM "timpFamilyNeedStatus" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID" WHERE t."NeedStatusID" <> 0;
+    WITH h AS (
+        INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size",
+            "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian", "EntryUserID", "EntryDate")
+        SELECT DISTINCT f."FamilyID", 0, coalesce(t."EffectiveDate", localtimestamp::date), t."FamilyFeeEffectiveDate", t."Size", 0, false, false, true, "criUserID", localtimestamp
+        FROM "timpFamilyIncome" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+        RETURNING "IncomeFeeID", "FamilyID", "EffectiveDate", "FamilyFeeEffectiveDate", "Size")
+    INSERT INTO "tlnkFamilyIncome" ("IncomeFeeID", "IncomeSourceID", "IncomeAmount", "FamilyMemberID", "FamilyMemberName")
+        SELECT h."IncomeFeeID", t."IncomeSourceID", coalesce(t."IncomeAmount", 0), t."FamilyMemberID", t."FamilyMemberName"
+        FROM "timpFamilyIncome" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+        JOIN h ON h."FamilyID" = f."FamilyID" AND h."EffectiveDate" = coalesce(t."EffectiveDate", localtimestamp::date)
+             AND h."FamilyFeeEffectiveDate" IS NOT DISTINCT FROM t."FamilyFeeEffectiveDate" AND h."Size" IS NOT DISTINCT FROM t."Size"
+        WHERE coalesce(t."IncomeSourceID", 0) <> 0;
+    INSERT INTO "tlnkFamilyNotes" ("FamilyID", "NotesDate", "Notes", "FamilyNoteTypeID", "Viewed", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."NotesDate", t."Notes",
+               (SELECT nt."FamilyNoteTypeID" FROM "tlkpFamilyNoteType" nt ORDER BY nt."FamilyNoteTypeCode" = '01' DESC, nt."FamilyNoteTypeID" LIMIT 1),
+               false, "criUserID", localtimestamp
+        FROM "timpFamilyNotes" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    INSERT INTO "tlnkFamilySpecialist" ("FamilyID", "SpecialistID", "PrimarySpecialist", "EntryUserID", "EntryDate")
+        SELECT f."FamilyID", t."SpecialistID", t."Primary", "criUserID", localtimestamp
+        FROM "timpFamilySpecialist" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID";
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpChild"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblChild" ("FamilyID", "ChildUniqueIdentifier", "CaseNumber", "FirstName", "LastName", "BirthDate", "GenderID", "EthnicityID",
+        "NativeLanguageID", "ConcurrentCare", "FirstEnrolled", "TermDate", "SSN", "FosterChild", "Exclude9600", "DefaultProgramID",
+        "TerminationReasonID", "LOA", "GuardianChild", "CD9608OnFile", "ExcludeFromFoodProgram", "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."ChildUniqueID") f."FamilyID", t."ChildUniqueID", t."CaseNumber", t."FirstName", t."LastName", t."BirthDate", t."GenderID",
+        nullif(t."EthnicityID", 0), nullif(t."NativeLanguageID", 0), t."ConcurrentCare", t."FirstEnrolled", t."TermDate", t."SSN", t."FosterChild",
+        t."Exclude9600", CASE WHEN trim(t."DefaultProgramID") ~ '^\d+$' THEN trim(t."DefaultProgramID")::integer END, nullif(t."TerminationReasonID", 0),
+        false, coalesce(t."LivesWithGuardian", false), false, false, "criUserID", localtimestamp
+    FROM "timpChild" t JOIN "tblFamily" f ON f."FamilyUniqueID" = t."FamilyUniqueID"
+    WHERE NOT EXISTS (SELECT 1 FROM "tblChild" c WHERE c."ChildUniqueIdentifier" = t."ChildUniqueID")
+    ORDER BY t."ChildUniqueID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- A child's emergency contact that is one of its family's parents (ChildEmergencyContact/Update of the rows -2, the
+-- primary parent, parent type 1, and -1, the secondary, 2): its phones are the parent's on the family record.
+CREATE OR REPLACE FUNCTION "UpdateFamilyEmergenecyContact"("criChildID" integer DEFAULT NULL, "criParenttypeID" integer DEFAULT NULL,
+    "criHomePhoneNumber" text DEFAULT NULL, "criCellPhoneNumber" text DEFAULT NULL, "criCellPhoneAddSMS" boolean DEFAULT NULL,
+    "criWorkPhoneNumber" text DEFAULT NULL, "criExtension" text DEFAULT NULL)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    UPDATE "tblFamily" f SET
+        "PrimaryHomePhone" = CASE WHEN "criParenttypeID" = 1 THEN "criHomePhoneNumber" ELSE f."PrimaryHomePhone" END,
+        "PrimaryCellPhone" = CASE WHEN "criParenttypeID" = 1 THEN "criCellPhoneNumber" ELSE f."PrimaryCellPhone" END,
+        "PrimaryAddSMS" = CASE WHEN "criParenttypeID" = 1 THEN coalesce("criCellPhoneAddSMS", f."PrimaryAddSMS") ELSE f."PrimaryAddSMS" END,
+        "PrimaryWorkPhone" = CASE WHEN "criParenttypeID" = 1 THEN "criWorkPhoneNumber" ELSE f."PrimaryWorkPhone" END,
+        "PrimaryWorkPhoneExtension" = CASE WHEN "criParenttypeID" = 1 THEN "criExtension" ELSE f."PrimaryWorkPhoneExtension" END,
+        "SecondaryHomePhone" = CASE WHEN "criParenttypeID" = 2 THEN "criHomePhoneNumber" ELSE f."SecondaryHomePhone" END,
+        "SecondaryCellPhone" = CASE WHEN "criParenttypeID" = 2 THEN "criCellPhoneNumber" ELSE f."SecondaryCellPhone" END,
+        "SecondaryAddSMS" = CASE WHEN "criParenttypeID" = 2 THEN coalesce("criCellPhoneAddSMS", f."SecondaryAddSMS") ELSE f."SecondaryAddSMS" END,
+        "SecondaryWorkPhone" = CASE WHEN "criParenttypeID" = 2 THEN "criWorkPhoneNumber" ELSE f."SecondaryWorkPhone" END,
+        "SecondaryWorkPhoneExtension" = CASE WHEN "criParenttypeID" = 2 THEN "criExtension" ELSE f."SecondaryWorkPhoneExtension" END
+    FROM "tblChild" c WHERE c."ChildID" = "criChildID" AND f."FamilyID" = c."FamilyID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- A child's schedule against its family's need (Schedule/ValidateByFamilyNeed): for each day of care on the
+-- schedule's lines (its working copy, tmpScheduleDetail, when criTemp is 1), a message when none of the family's
+-- need schedules in force on the schedule's start (each need's latest schedule then) covers that day, or when the
+-- care starts before or stops after the need hours of that day (travel time added). No rows: the need covers it.
+CREATE OR REPLACE FUNCTION "Schedule_FamilyNeedScheduleComparison"("criScheduleID" integer DEFAULT NULL, "criTemp" integer DEFAULT 1)
+RETURNS SETOF text
+LANGUAGE sql STABLE AS $$
+    WITH s AS (SELECT sc."ScheduleID", c."FamilyID", coalesce(sc."StartDate", current_date) AS on_date
+               FROM "tblSchedule" sc JOIN "tblChild" c ON c."ChildID" = sc."ChildID" WHERE sc."ScheduleID" = "criScheduleID"),
+    care AS (
+        SELECT d."DayID", d.start, d.stop FROM (
+            SELECT dd."DayID", t."StartTime"::time AS start, t."StopTime"::time AS stop FROM "tmpScheduleDetail" t
+            JOIN "tmpScheduleDetailDay" dd ON dd."ScheduleDetailID" = t."ScheduleDetailID"
+            WHERE t."ScheduleID" = "criScheduleID" AND coalesce("criTemp", 1) = 1 AND NOT t."Variable"
+            UNION ALL
+            SELECT dd."DayID", t."StartTime"::time, t."StopTime"::time FROM "tblScheduleDetail" t
+            JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = t."ScheduleDetailID"
+            WHERE t."ScheduleID" = "criScheduleID" AND coalesce("criTemp", 1) <> 1 AND NOT t."Variable") d),
+    need AS (
+        SELECT x.day, min(x.start) AS start, max(x.stop) AS stop FROM (
+            SELECT day, l."StartTime"::time - make_interval(mins => coalesce(l."StartTravelTimeMinutes", 0)::int) AS start,
+                   l."StopTime"::time + make_interval(mins => coalesce(l."EndTravelTimeMinutes", 0)::int) AS stop
+            FROM s JOIN "tblFamilyServiceNeed" n ON n."FamilyID" = s."FamilyID"
+                AND coalesce(n."ServiceStartDate", '-infinity') <= s.on_date AND coalesce(n."ServiceStopDate", 'infinity') >= s.on_date
+            JOIN LATERAL (SELECT ns."FamilyServiceNeedScheduleID" FROM "tblFamilyServiceNeedSchedule" ns
+                          WHERE ns."FamilyServiceNeedID" = n."FamilyServiceNeedID" AND coalesce(ns."EffectiveDate", '-infinity') <= s.on_date
+                          ORDER BY ns."EffectiveDate" DESC NULLS LAST LIMIT 1) ns ON true
+            JOIN "tblFamilyServiceNeedScheduleDetail" l ON l."FamilyServiceNeedScheduleID" = ns."FamilyServiceNeedScheduleID"
+            CROSS JOIN LATERAL unnest(ARRAY[1, 2, 3, 4, 5, 6, 7], ARRAY[l."Sunday", l."Monday", l."Tuesday", l."Wednesday", l."Thursday", l."Friday", l."Saturday"]) AS w(day, covered)
+            WHERE w.covered OR l."Variable") x
+        GROUP BY x.day)
+    SELECT CASE WHEN need.day IS NULL THEN 'Care on ' || dn || ' falls on no day of the family''s need schedules.'
+                ELSE 'Care on ' || dn || ' from ' || to_char(care.start, 'HH24:MI') || ' to ' || to_char(care.stop, 'HH24:MI')
+                     || ' is outside the family''s need hours (' || to_char(need.start, 'HH24:MI') || ' to ' || to_char(need.stop, 'HH24:MI') || ').' END
+    FROM care LEFT JOIN need ON need.day = care."DayID"
+    CROSS JOIN LATERAL (SELECT (ARRAY['Sunday', 'Monday', 'Tuesday', 'Wednesday', 'Thursday', 'Friday', 'Saturday'])[care."DayID"] AS dn) d
+    WHERE need.day IS NULL OR care.start < need.start OR care.stop > need.stop
+    ORDER BY care."DayID", care.start
+$$;
 RESET check_function_bodies;
