@@ -5077,15 +5077,16 @@ ALTER TABLE "tblAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
 ALTER TABLE "tarcAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
 -- case-family: a new family takes the next number of the FamilyID counter (spGetNextID), the one the E-List import
 -- takes through GetNextID: FamilyRepository.Create leaves FamilyID to the database.
-CREATE FUNCTION "tblFamily_NextID"() RETURNS trigger LANGUAGE plpgsql AS $$
+-- (The key column, named as its counter, is the trigger's argument.)
+CREATE FUNCTION "NextIDFromCounter"() RETURNS trigger LANGUAGE plpgsql AS $$
 BEGIN
-    IF coalesce(NEW."FamilyID", 0) = 0 THEN
-        NEW."FamilyID" := "spGetNextID"('FamilyID');
+    IF coalesce((to_jsonb(NEW) ->> TG_ARGV[0])::integer, 0) = 0 THEN
+        NEW := jsonb_populate_record(NEW, jsonb_build_object(TG_ARGV[0], "spGetNextID"(TG_ARGV[0])));
     END IF;
     RETURN NEW;
 END
 $$;
-CREATE TRIGGER "tblFamily_NextID" BEFORE INSERT ON "tblFamily" FOR EACH ROW EXECUTE FUNCTION "tblFamily_NextID"();
+CREATE TRIGGER "tblFamily_NextID" BEFORE INSERT ON "tblFamily" FOR EACH ROW EXECUTE FUNCTION "NextIDFromCounter"('FamilyID');
 -- case-family: a notice's action-form record takes the notice's own FamilyNOAID (FamilyNOAController.DisplayActionForm
 -- creates it with FamilyNOAID set), as the other action-form tables do.
 ALTER TABLE "tlnkFamilyNOA_TALREVAN_ST110A" ALTER COLUMN "FamilyNOAID" DROP IDENTITY;
@@ -5114,6 +5115,9 @@ CREATE TABLE IF NOT EXISTS "tblFamilyFeeStatementSetting" (
     "RemittanceState" text,
     "RemittanceZip" text
 );
+-- case-child-provider: a notice generated from a child's program or schedule (GenerateNOA) is saved without a key: it
+-- takes the next number of the FamilyNOAID counter, the one FamilyNOAController takes through GetNextID.
+CREATE TRIGGER "tlnkFamilyNOA_NextID" BEFORE INSERT ON "tlnkFamilyNOA" FOR EACH ROW EXECUTE FUNCTION "NextIDFromCounter"('FamilyNOAID');
 -- As SQL Server moves an identity past a key inserted explicitly, each identity sequence moves past the keys that
 -- rows take (the code gives some keys itself, e.g. from spGetNextID), so the keys the database gives next are free.
 CREATE FUNCTION "IdentityPastKey"() RETURNS trigger LANGUAGE plpgsql AS $$

@@ -12,9 +12,9 @@ Public Class ProviderDirectDepositNotificationValidator
         Me.Validations = New List(Of ValidationBase)
         Me.repository = repository
 
-        Me.Validations.Add(New ValidateDate("StartDate", "The start date you entered is invalid."))
-        Me.Validations.Add(New ValidateDate("StopDate", "The stop date you entered is invalid."))
-        Me.Validations.Add(New ValidateDateRange("StartDate", "StopDate", "Stop date must be on or after start date."))
+        Me.Validations.Add(New ValidateDate("PaymentStartDate", "The start date you entered is invalid."))
+        Me.Validations.Add(New ValidateDate("PaymentStopDate", "The stop date you entered is invalid."))
+        Me.Validations.Add(New ValidateDateRange("PaymentStartDate", "PaymentStopDate", "Stop date must be on or after start date."))
     End Sub
 
     Public Function Validate(ByRef needstatusToValidate As ProviderDirectDepositNotification) As Boolean Implements ICustomEntityValidator(Of ProviderDirectDepositNotification).Validate

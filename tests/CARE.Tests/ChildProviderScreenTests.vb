@@ -41,6 +41,33 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
+    <Fact>
+    Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
+        Dim code = "C" & TestData.UniqueText()
+        Dim text = "Notice " & TestData.UniqueText()
+        Using db As New CAREEntities
+            Dim type As New FamilyNOAType With {.Name = "Type " & code}
+            Dim category As New FamilyNOACategory With {.Name = "Category " & code, .Code = code}
+            db.FamilyNOATypes.AddObject(type)
+            db.FamilyNOACategories.AddObject(category)
+            db.SaveChanges()
+            db.FamilyNOATemplates.AddObject(New FamilyNOATemplate With {.FamilyNOATypeID = type.ID, .FamilyNOACategoryID = category.ID, .NOAText = text})
+            db.SaveChanges()
+        End Using
+        Dim query = "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=" & code
+        Assert.Contains("""count"":1", Site.GetPage("/CaseManagement/ChildProgram/NOATemplateCount" & query))
+        Dim generated = Site.GetPage("/CaseManagement/ChildProgram/GenerateNOA" & query & "&TemplateID=0")
+        Dim noaID = CInt(Regex.Match(generated, """NOAID"":(\d+)").Groups(1).Value)
+        Using db As New CAREEntities
+            Dim noa = db.FamilyNOAs.Single(Function(n) n.ID = noaID)
+            Assert.Equal(familyID, noa.FamilyID)
+            Assert.Equal(text, noa.NOAText)
+        End Using
+    End Sub
+
     ''' <summary>J057: a provider is added (a missing provider type refused) and its general and program tabs save.</summary>
     <Fact>
     Public Sub ProviderIsAddedAndItsTabsSave()
@@ -60,7 +87,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab.</summary>
+    ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -69,6 +96,7 @@ Public Class ChildProviderScreenTests
 
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Assert.Contains("/CaseManagement/Schedule/Show/" & scheduleID & """", Site.GetPage("/CaseManagement/Child/Schedules/" & childID))
+        Assert.Contains("/CaseManagement/Child/Show/" & childID & """", Site.GetPage("/CaseManagement/Provider/Children/" & providerID))
         Using db As New CAREEntities
             Dim schedule = db.Schedules.Single(Function(s) s.ID = scheduleID)
             Assert.Equal(providerID, schedule.ProviderID)
@@ -80,7 +108,7 @@ Public Class ChildProviderScreenTests
     ''' J072 and the rules its rows rest on: a weekly row added to the schedule's working copy is saved; its rate is
     ''' checked against the regional market rate (RMR) and its days against the provider's hours.
     ''' </summary>
-    <Fact(Skip:="Passes alone; after the whole suite a lookup row it reads is missing (order dependence not yet traced).")>
+    <Fact>
     Public Sub WeeklyRowIsSavedAndCheckedAgainstTheRMRAndTheProviderHours()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -103,11 +131,20 @@ Public Class ChildProviderScreenTests
                 .ProviderTypeID = providerTypeID, .AgeBracketID = bracket.ID, .CareTimeID = careTime.ID, .RateTypeID = rateType.ID, .Rate = 250})
             db.SaveChanges()
             rateTypeID = rateType.ID
-            regularID = db.PaymentTypes.Single(Function(t) t.Code = "01").ID
+            ' The schedule code names the regular payment type by its code, 01: made here where the database lacks it.
+            Dim regular = db.PaymentTypes.FirstOrDefault(Function(t) t.Code = "01")
+            If regular Is Nothing Then
+                regular = New PaymentType With {.Name = "Regular", .Code = "01", .ShowOnProviderPaymentEntry = True}
+                db.PaymentTypes.AddObject(regular)
+                db.SaveChanges()
+            End If
+            regularID = regular.ID
         End Using
 
         Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
         Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
+        ' The child has no program: the row's form still opens (the schedule's program is then 0).
+        Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
         Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                   "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
         Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
@@ -129,7 +166,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J059, J062, J064, J068) and the
+    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J058, J059, J062, J064, J068) and the
     ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
     ''' </summary>
     <Theory>
@@ -145,6 +182,7 @@ Public Class ChildProviderScreenTests
     <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}")>
     <InlineData("/CaseManagement/Child/{c}/FixedPayment/Add", "Child/FixedPayment/{c}", "ChildID={c}|StartDate=01/01/2027|ProgramID={g}|Amount=10|Description={u}")>
     <InlineData("/CaseManagement/ProviderContact/Add?parentId={p}", "Provider/Contact/{p}", "ProviderID={p}|Detail={d}")>
+    <InlineData("/CaseManagement/ProviderDirectDepositNotification/Add?parentId={p}", "Provider/DirectDeposit/{p}", "ProviderID={p}|PaymentStartDate=01/01/2027|PaymentStopDate=01/31/2027|DetailDescription1={u}")>
     Public Sub SubScreenAddsARowThatItsTabLists(addPath As String, tab As String, fields As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())

@@ -33,6 +33,30 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName"
 $$;
 
+-- ProviderRepository.Children (the provider's Children tab): each schedule that a child has with the provider, the
+-- child's age today, the schedule's regular (payment type 01) and vacation (02) rates and its rows' program codes,
+-- and the family's primary specialist.
+CREATE OR REPLACE FUNCTION "Provider_ChildList"("criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ChildAge" numeric, "ChildName" text, "ProviderID" integer, "StopDate" timestamp,
+    "RegFullTimeRate" numeric, "RegPartTimeRate" numeric, "ProgramCode" text, "VacFullTimeRate" numeric,
+    "VacPartTimeRate" numeric, "FamilySpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1),
+           c."LastName" || ', ' || c."FirstName", s."ProviderID", s."StopDate",
+           max(d."FullTimeRate") FILTER (WHERE t."PaymentTypeCode" = '01'), max(d."PartTimeRate") FILTER (WHERE t."PaymentTypeCode" = '01'),
+           string_agg(DISTINCT g."ProgramCode", ', '),
+           max(d."FullTimeRate") FILTER (WHERE t."PaymentTypeCode" = '02'), max(d."PartTimeRate") FILTER (WHERE t."PaymentTypeCode" = '02'),
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = c."FamilyID" ORDER BY fs."PrimarySpecialist" DESC, fs."FamilySpecialistID" LIMIT 1)
+    FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    LEFT JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = d."ProgramID"
+    WHERE s."ProviderID" = "criProviderID"
+    GROUP BY s."ScheduleID", c."ChildID"
+    ORDER BY c."LastName", c."FirstName", s."StopDate" DESC NULLS FIRST
+$$;
+
 -- ProviderRepository.Search_TrustLine: providers by ID, secondary ID, name (part) and case number (part); empty
 -- criteria match all.
 CREATE OR REPLACE FUNCTION "SearchProviderTrustline"("criProviderID" integer DEFAULT NULL, "criSecondaryID" text DEFAULT NULL,
@@ -80,6 +104,15 @@ CREATE OR REPLACE FUNCTION "NOATemplateCount"("criFamilyID" integer DEFAULT NULL
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode")
+$$;
+
+-- GetNOATemplateID: the template that GenerateNOA takes when none was chosen (the one the count found), the first of
+-- NOATemplateList; 0 when there is none.
+CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criNOACategoryCode" text DEFAULT NULL)
+RETURNS smallint
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT "NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") LIMIT 1), 0)::smallint
 $$;
 
 -- ScheduleController.MaximumEnrollmentCheck: 1 when the provider (classroom) has a maximum enrollment and as many

@@ -38,17 +38,17 @@ RETURNS SETOF integer LANGUAGE sql STABLE AS $$
 $$;
 
 -- The program of a schedule: the schedule child's program entry in force at the schedule's start (else the
--- latest one that started before it, else the child's first). ScheduleDetailTempRepository (ProgramSource not 2).
+-- latest one that started before it, else the child's first; 0 for a child with none). ScheduleDetailTempRepository (ProgramSource not 2).
 CREATE OR REPLACE FUNCTION "ScheduleDetail_GetProgram"("criScheduleID" integer DEFAULT NULL)
 RETURNS SETOF integer LANGUAGE sql STABLE AS $$
-    SELECT cp."ProgramID"
+    SELECT coalesce((SELECT cp."ProgramID"
     FROM "tblSchedule" s JOIN "tlnkChildProgram" cp ON cp."ChildID" = s."ChildID"
     WHERE s."ScheduleID" = "criScheduleID"
     ORDER BY (coalesce(cp."StartDate", '-infinity') <= coalesce(s."StartDate", localtimestamp)
               AND coalesce(cp."StopDate", 'infinity') >= coalesce(s."StartDate", localtimestamp)) DESC,
              (coalesce(cp."StartDate", '-infinity') <= coalesce(s."StartDate", localtimestamp)) DESC,
              cp."StartDate" DESC NULLS LAST
-    LIMIT 1
+    LIMIT 1), 0)
 $$;
 
 -- Gives one provider (criProviderID; none given: every provider) the chosen federal holidays (criHolidayDates:

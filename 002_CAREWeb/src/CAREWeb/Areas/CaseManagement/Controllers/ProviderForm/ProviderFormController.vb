@@ -371,9 +371,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
             Dim newItem As ProviderDirectDepositNotification = entityRecord
             PropertyList.Add("ProviderID")
-            PropertyList.Add("Description")
-            PropertyList.Add("StartDate")
-            PropertyList.Add("StopDate")
+            PropertyList.Add("DetailDescription1")
+            PropertyList.Add("PaymentStartDate")
+            PropertyList.Add("PaymentStopDate")
             If TryUpdateModel(newItem, PropertyList.ToArray(), form.ToValueProvider) Then 'faster
 
                 Return newItem  ' return the new item so it can be saved
