@@ -5118,6 +5118,9 @@ CREATE TABLE IF NOT EXISTS "tblFamilyFeeStatementSetting" (
 -- case-child-provider: a notice generated from a child's program or schedule (GenerateNOA) is saved without a key: it
 -- takes the next number of the FamilyNOAID counter, the one FamilyNOAController takes through GetNextID.
 CREATE TRIGGER "tlnkFamilyNOA_NextID" BEFORE INSERT ON "tlnkFamilyNOA" FOR EACH ROW EXECUTE FUNCTION "NextIDFromCounter"('FamilyNOAID');
+-- case-child-provider: the schedule screens list the family fee descriptions after their own "Private/Full Fee",
+-- keyed 1 (ScheduleController.Show, Enrollment): the descriptions are numbered from 2.
+ALTER TABLE "tblFamilyFeeDescription" ALTER COLUMN "FamilyFeeDescriptionID" RESTART WITH 2;
 -- As SQL Server moves an identity past a key inserted explicitly, each identity sequence moves past the keys that
 -- rows take (the code gives some keys itself, e.g. from spGetNextID), so the keys the database gives next are free.
 CREATE FUNCTION "IdentityPastKey"() RETURNS trigger LANGUAGE plpgsql AS $$

@@ -147,6 +147,8 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
         Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                   "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+        ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
+        Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
         Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
         Using db As New CAREEntities
             Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)

@@ -180,7 +180,8 @@ $$;
 -- effect on the schedule's date (today with criUseCurrentDate) for the provider's RMR description, the provider
 -- type, the child's age bracket on that date, the row's care time (its weekly hours, else its hours, within the care
 -- time's range) and rate type, times the RMR multiplier in effect for the description (1 when none applies).
--- The row's rate is its part-time rate for a part-time care time, else its full-time rate.
+-- The row's rate is its part-time rate for a part-time care time, else its full-time rate. Where age brackets or care
+-- times overlap, a row is checked once, against one that has an RMR (as ValidateRMR.ReturnRMR takes one that has).
 CREATE OR REPLACE FUNCTION "Schedule_ValidateRMR"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
     "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
@@ -229,12 +230,36 @@ LANGUAGE sql STABLE AS $$
            r."RateTypeID", coalesce(r.ctcode, ''), r.rate, r.descid, r.eff, (r.mult)."EffectiveDate", coalesce((r.mult)."Multiplier", 1),
            (r.rmr)."Rate", (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1),
            coalesce(r.rate > (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1), false)
-    FROM r LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = r.ptid
+    FROM (SELECT DISTINCT ON (r."ScheduleDetailID") r.* FROM r
+          ORDER BY r."ScheduleDetailID", (r.rmr) IS NULL, r."AgeBracketId" DESC, r."CareTimeID" DESC) r
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = r.ptid
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = r."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = r."RateTypeID"
     LEFT JOIN "tlkpRMRDescription" de ON de."RMRDescriptionID" = r.descid
     WHERE r.rate IS NOT NULL AND ((r.rmr) IS NULL OR r.rate > (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1))
     ORDER BY r."PaymentTypeID", r."ScheduleDetailID"
+$$;
+
+-- ValidateRMR.atm (the weekly rows' totals, ScheduleEnrollmentController.CalculateTotals): the same check, through
+-- DatabaseUtilities; the first exception becomes an RMRException, whose dates and hours it takes as values (a row
+-- checked with no multiplier in effect gives the schedule's date).
+CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateRMR"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
+    "criUseCurrentDate" boolean DEFAULT NULL, "criTemp" boolean DEFAULT NULL)
+RETURNS TABLE ("ProviderType" text, "AgeBracket" text, "PaymentType" text, "CareTime" text, "RateType" text,
+    "RMREffectiveDate" timestamp, "RMRDescription" text, "ScheduleDetailID" integer, "ScheduleID" integer, "ProviderTypeID" integer,
+    "PaymentTypeID" integer, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric,
+    "RateTypeID" integer, "CareTimeCode" text, "Rate" numeric, "RMRDescriptionID" integer, "ScheduleEffectiveDate" timestamp,
+    "MultiplierEffectiveDate" timestamp, "RMRMultiplier" numeric, "BaseRMR" numeric, "MarketRate" numeric, "AboveRMR" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT v."ProviderType", v."AgeBracket", v."PaymentType", v."CareTime", v."RateType", v."RMREffectiveDate", v."RMRDescription",
+           v."ScheduleDetailID", v."ScheduleID", v."ProviderTypeID", v."PaymentTypeID", v."StartTime", v."StopTime",
+           coalesce(v."Hours", 0), coalesce(v."WeeklyHours", 0), v."RateTypeID", v."CareTimeCode", v."Rate", v."RMRDescriptionID",
+           v."ScheduleEffectiveDate", coalesce(v."MultiplierEffectiveDate", v."ScheduleEffectiveDate"), v."RMRMultiplier",
+           v."BaseRMR", v."MarketRate", v."AboveRMR"
+    FROM "Schedule_ValidateRMR"("criScheduleID", "criChildID", "criProviderID", "criProviderTypeID", "criStartDate", "criStopDate",
+        "criWeeklyHoursRegular", "criWeeklyHoursVacation", "criUseCurrentDate", "criTemp") v
 $$;
 
 -- ChildValidator.ValidateTermDateCascade (listed as unreached; the child update runs it): 0 with no termination
