@@ -1010,3 +1010,37 @@ LANGUAGE sql AS $$
           AND coalesce(n."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'))
     WHERE s."ChildID" = "criChildID"
 $$;
+
+-- FamilyCaseNoteRepository.SendMessage (a family note saved with "send message"): the note's text is sent to the
+-- family communication it names (a phone number at its carrier's text gateway), kept as a text sent to the family
+-- (tblSMSSend, object type 0) by the user who last saved the note, and the note's LastSentDate becomes today.
+CREATE OR REPLACE FUNCTION "spSendNoteAsMessage"("crifamilyNoteID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tblSMSSend" ("ObjectTypeID", "ObjectID", "Message", "UserID", "SendDate")
+    SELECT 0, n."FamilyID", n."Notes", coalesce(n."UpdateUserID", n."EntryUserID"), localtimestamp
+    FROM "tlnkFamilyNotes" n JOIN "tlnkFamilyCommunication" c ON c."FamilyCommunicationID" = n."FamilyCommunicationID"
+    WHERE n."FamilyNotesID" = "crifamilyNoteID";
+    UPDATE "tlnkFamilyNotes" n SET "LastSentDate" = current_date
+    WHERE n."FamilyNotesID" = "crifamilyNoteID" AND n."FamilyCommunicationID" IS NOT NULL;
+$$;
+
+-- FamilyNOARepository.ProviderOtherDocuments / participantOtherDocuments (a notice's ST1-10A form): the provider's
+-- (participant's) other documents linked to the notice (criAssigned 1), or the others, by name.
+CREATE OR REPLACE FUNCTION "ProviderOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpProviderOtherDocuments_ST110A"
+LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpProviderOtherDocuments_ST110A" d
+    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAProviderOtherDocuments_ST110A" l
+                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ProviderOtherDocumentsID" = d."ProviderOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ProviderOtherDocuments"
+$$;
+
+CREATE OR REPLACE FUNCTION "ParticipantOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpParticipantOtherDocuments_ST110A"
+LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpParticipantOtherDocuments_ST110A" d
+    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAParticipantOtherDocuments_ST110A" l
+                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ParticipantOtherDocumentsID" = d."ParticipantOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ParticipantOtherDocuments"
+$$;
