@@ -46,7 +46,7 @@ Public Class ReportEngineJobTests
     End Sub
 
     ' The month labels are fields that ReportStart fills before DataInitialize adds them.
-    <Fact(Skip:="srptCalWORKsCaseload (reports_a.sql) returns no TotalChildMonthsCAPPEmergency/TotalCAPPEmergencyPayments and NULL month counts for an empty stage, which FetchData reads")>
+    <Fact>
     Public Sub J115_CalWORKsCaseload()
         Dim file = Report("/Reports/CalWORKsCaseloadReport/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2")
         For Each label In {"February", "Feb 26", "Jan 28", "Sept", "1234.5600"}

@@ -187,9 +187,10 @@ Public Class ReportsATests
     <Fact>
     Public Sub J119_J120_CCB18DetailAndCD9400()
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
-        ' The CCB-18 form itself shows the comments of the division's saved header (its layout binds no other column).
+        ' The CCB-18 form itself shows the header values posted with it and the comments of the division's saved header.
         Site.Fetch(Site.Cookies, "/Reports/CCB18Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T))
-        AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026"), "Comment " & T)
+        AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026",
+                         "CountyName", "County " & T, "Version", "V" & T), "Comment " & T, "County " & T, "V" & T, "February", "03/01/2026")
         ' The division's header (agency name) saved on its screen heads the CD-9400.
         Site.Fetch(Site.Cookies, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
@@ -227,6 +228,17 @@ Public Class ReportsATests
         Dim march = Rows("srptAccrualSummary", New SqlParameter("@criStartDate", #3/1/2026#), New SqlParameter("@criStopDate", #3/31/2026#), New SqlParameter("@criProgramID", Prog))(0)
         Assert.Equal({0D, 1234.56D, 1234.56D}, {CDec(march("CurrentAmount")), CDec(march("PriorAmount")), CDec(march("YTDAmount"))})
         Assert.Empty(Rows("srptAccrualSummary", New SqlParameter("@criStartDate", #2/1/2026#), New SqlParameter("@criStopDate", #2/28/2026#), New SqlParameter("@criProgramID", Prog)))
+    End Sub
+
+    <Fact>
+    Public Sub CalWORKsStage2ChildTimesOutAfter24MonthsAndMovesToStage3()
+        ' In Stage 2 from June 2024, in a division of its own: its 24 months end in May 2026, the fourth month from February.
+        Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & ", ""Stage2Date"" = '2024-06-01', ""Stage3Date"" = NULL, ""Stage3Stop"" = NULL WHERE ""FamilyID"" = " & Fam)
+        Dim r = Rows("srptCalWORKsCaseload", New SqlParameter("@criStartDate", #2/1/2026#), New SqlParameter("@criStopDate", #2/28/2026#), New SqlParameter("@criDivisionID", div))(0)
+        Assert.Equal({1, 1, 0, 1, 1}, {"Stage2ServicesCurrent", "Month4", "Month5", "TransferToStage3Jun", "TotalTransferToStage3"}.Select(Function(c) CInt(r(c))).ToArray())
+        Assert.Equal(1234.56D, CDec(r("TotalStage2Payments")))
+        Assert.Equal(0, CInt(r("Stage3ServicesCurrent")))
     End Sub
 
     <Fact>

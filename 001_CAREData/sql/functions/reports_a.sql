@@ -970,28 +970,61 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The CalWORKs caseload report: per stage the children served in the month, the new ones (no payment in the twelve
--- months before), the payments, and the families moved to Stage 3 in the month.
+-- months before), the payments and the child months they pay for, the care by a secondary provider (a schedule that
+-- is not the child's primary one), the Stage 2 children whose 24 months run out in the month and each of the next 23
+-- (Month1-24), the children moved to Stage 3 in the month, and those who will move in each of the next twelve (by their
+-- Stage 3 date, else the end of their 24 months in Stage 2).
+-- No column marks CAPP emergency care, so its lines stay 0.
 CREATE OR REPLACE FUNCTION "srptCalWORKsCaseload"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criIncludeChildrenOnLOA" boolean DEFAULT false, "criLimitByChildTermDate" boolean DEFAULT false,
     "criLimitByFamilyTermDate" boolean DEFAULT false, "criRequireActiveSchedule" boolean DEFAULT false, "criDataSource" integer DEFAULT 0)
 RETURNS TABLE ("ReportYear" integer, "ReportMonth" text, "Stage2ServicesCurrent" bigint, "Stage2ServicesNewCurrent" bigint,
-               "TotalStage2Payments" numeric, "TotalChildMonthsStage2" bigint, "Stage3ServicesCurrent" bigint, "Stage3ServicesNewCurrent" bigint,
+               "Stage2NonTransferFromStage1Current" bigint, "TotalStage2Payments" numeric, "TotalChildMonthsStage2" bigint,
+               "Stage3ServicesCurrent" bigint, "Stage3ServicesNewCurrent" bigint, "Stage1TransferToState3" bigint,
                "TotalStage3Payments" numeric, "TotalChildMonthsStage3" bigint, "CAPPServicesCurrent" bigint, "CAPPServicesNewCurrent" bigint,
-               "TotalCAPPPayments" numeric, "TotalChildMonthsCAPP" bigint, "TransferToStage3" bigint)
+               "TotalCAPPPayments" numeric, "TotalChildMonthsCAPP" bigint, "CAPPEmergencyServicesCurrent" bigint,
+               "TotalCAPPEmergencyPayments" numeric, "TotalChildMonthsCAPPEmergency" bigint, "CAPPEmergencyTransferToRegular" bigint,
+               "Stage2SecondaryProviderChildCount" bigint, "Stage2SecondaryProviderDayCount" bigint, "Stage2SecondaryProviderPaymentAmount" numeric,
+               "Stage3SecondaryProviderChildCount" bigint, "Stage3SecondaryProviderDayCount" bigint, "Stage3SecondaryProviderPaymentAmount" numeric,
+               "CAPPSecondaryProviderChildCount" bigint, "CAPPSecondaryProviderDayCount" bigint, "CAPPSecondaryProviderPaymentAmount" numeric,
+               "Month1" bigint, "Month2" bigint, "Month3" bigint, "Month4" bigint, "Month5" bigint, "Month6" bigint, "Month7" bigint, "Month8" bigint, "Month9" bigint, "Month10" bigint, "Month11" bigint, "Month12" bigint, "Month13" bigint, "Month14" bigint, "Month15" bigint, "Month16" bigint, "Month17" bigint, "Month18" bigint, "Month19" bigint, "Month20" bigint, "Month21" bigint, "Month22" bigint, "Month23" bigint, "Month24" bigint, "TransferToStage3" bigint, "TransferToStage3Jul" bigint, "TransferToStage3Aug" bigint, "TransferToStage3Sep" bigint, "TransferToStage3Oct" bigint, "TransferToStage3Nov" bigint, "TransferToStage3Dec" bigint, "TransferToStage3Jan" bigint, "TransferToStage3Feb" bigint, "TransferToStage3Mar" bigint, "TransferToStage3Apr" bigint, "TransferToStage3May" bigint, "TransferToStage3Jun" bigint, "TotalTransferToStage3" bigint)
 LANGUAGE sql STABLE AS $$
     WITH d AS (SELECT * FROM "srptCalWORKsCaseload_DetailListing"("criStartDate", "criStopDate", "criDivisionID", "criIncludeChildrenOnLOA",
                    "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criRequireActiveSchedule", "criDataSource", NULL)),
-         n AS (SELECT d.*, d."MonthsOfService" = 1 AS new FROM d)
+         n AS (SELECT d.*, d."MonthsOfService" = 1 AS new, f."Stage1Date" IS NOT NULL AS stage1 FROM d JOIN "tblFamily" f USING ("FamilyID")),
+         -- the month's payments to a provider whose schedule for the child is not the primary one
+         s AS (SELECT d."Box", x."ChildID", x."StopDate"::date - x."StartDate"::date + 1 AS days, x."Total"
+               FROM d JOIN "rptaPayments"(CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x ON x."ChildID" = d."ChildID" AND x."ProgramID" = d."ProgramID"
+               WHERE NOT x."Void" AND x."StartDate" BETWEEN "criStartDate" AND "criStopDate"
+                 AND EXISTS (SELECT 1 FROM "tblSchedule" c WHERE c."ChildID" = x."ChildID" AND c."ProviderID" = x."ProviderID" AND NOT c."PrimaryProvider"
+                             AND c."StartDate" <= "criStopDate" AND coalesce(c."StopDate", 'infinity') >= "criStartDate")),
+         k AS (SELECT f."Stage2Date", f."Stage3Date", "rptaCalWORKsStage"(f, "criStartDate") stage, c."ChildID" FROM "tblFamily" f JOIN "tblChild" c USING ("FamilyID")
+               WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (c."TermDate" IS NULL OR c."TermDate" >= "criStartDate")),
+         m AS (SELECT array_agg((SELECT count(*) FROM k WHERE k.stage = 2
+                   AND date_trunc('month', k."Stage2Date" + interval '24 months' - interval '1 day') = "criStartDate" + i * interval '1 month') ORDER BY i) a
+               FROM generate_series(0, 23) i),
+         t AS (SELECT array_agg((SELECT count(*) FROM k WHERE k.stage <> 3
+                   AND date_trunc('month', coalesce(k."Stage3Date", k."Stage2Date" + interval '24 months')) = x) ORDER BY extract(month FROM x)) a
+               FROM generate_series(date_trunc('month', "criStartDate") + interval '1 month', date_trunc('month', "criStartDate") + interval '12 months', interval '1 month') x)
     SELECT extract(year FROM "criStartDate")::int, to_char("criStartDate", 'FMMonth'),
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 1), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 1),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1 AND new AND NOT stage1),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 1), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 1), 0)::bigint,
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 2), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 2),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2 AND new AND stage1),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 2), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 2), 0)::bigint,
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 3), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 3),
-           (SELECT count(*) FROM "tblFamily" f WHERE f."Stage3Date" BETWEEN "criStartDate" AND "criStopDate"
-              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID"))
-    FROM n
+           coalesce(sum("Total") FILTER (WHERE "Box" = 3), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 3), 0)::bigint,
+           0::bigint, 0::numeric, 0::bigint, 0::bigint,
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 1), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 1),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 1),
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 2), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 2),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 2),
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 3), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 3),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 3),
+           m.a[1], m.a[2], m.a[3], m.a[4], m.a[5], m.a[6], m.a[7], m.a[8], m.a[9], m.a[10], m.a[11], m.a[12], m.a[13], m.a[14], m.a[15], m.a[16], m.a[17], m.a[18], m.a[19], m.a[20], m.a[21], m.a[22], m.a[23], m.a[24],
+           (SELECT count(*) FROM k WHERE k."Stage3Date" BETWEEN "criStartDate" AND "criStopDate"), t.a[7], t.a[8], t.a[9], t.a[10], t.a[11], t.a[12], t.a[1], t.a[2], t.a[3], t.a[4], t.a[5], t.a[6], (SELECT sum(v) FROM unnest(t.a) v)::bigint
+    FROM n, m, t GROUP BY m.a, t.a
 $$;
 
 -- CD-9400 monthly attendance: one row per child with the month's days (hours attended, @ an excused and A an
