@@ -1380,8 +1380,37 @@ LANGUAGE sql STABLE AS $$
            AND (coalesce(tsstop, 0) = 0 OR t."TimeSheetID" <= tsstop)))
 $$;
 
+-- The columns of an attendance sheet's day (srptTimeSheet_Default and the agencies' sheets built on it).
+DO $$ BEGIN
+    IF to_regtype('"rptaTimeSheetDay"') IS NULL THEN
+        CREATE TYPE "rptaTimeSheetDay" AS ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" integer, "MonthName" text,
+               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
+               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
+               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
+               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
+               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
+               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "SpecialistPhone" text, "SpecialistExtension" text,
+               "SpecialistEmail" text, "SecondaryParentFirstName" text, "SecondaryParentLastName" text, "FamilyPhone" text, "CaseNumber" text,
+               "SpanishSpeaking" boolean, "AccountantFirstName" text, "AccountantLastName" text, "AgencyID" integer, "AgencyAddress2" text,
+               "AgencyEmail" text, "DayOfWeek" integer, "Month" text, "Year" text, "ScheduleYear" integer, "FullMonthName" text,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleStartDate" timestamp, "ScheduleStopDate" timestamp, "MaxWeeklyHours" numeric,
+               "PayActual" boolean, "PayEnrolled" boolean, "Memo" boolean, "ClassName" text, "ProgramID" integer, "ProgramName" text,
+               "ProgramDisplay" text, "ProviderTypeCode" text, "BirthDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric,
+    "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "Phone" text, "CityStateZip" text,
+    "AbsenceCharge" boolean, "PrimaryHomePhone" text, "FamilyAddress1" text, "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text,
+    "FamilyZipCode" text, "ChildName" text, "FamilyName" text, "SpecialistName" text, "DepartmentPhone" text, "DepartmentExtension" text,
+    "AgencyFaxNumber" text, "DisplayCode" text, "Variable" boolean, "SchedStopDate" timestamp, "AttStopDate" timestamp,
+    "ReportMonthPart" integer, "ReportYearPart" integer, "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric,
+    "rThuHours" numeric, "rFriHours" numeric, "rSatHours" numeric, "rWeeklyHours" numeric, "Premium" boolean, "ConcurrentCare" boolean,
+    "HasFees" boolean, "ProgramGroupCode" text, "IsPDPSProgramGroup" boolean);
+    END IF;
+END $$;
+
 -- The default attendance sheet: each day of each sheet's month with whether the schedule covers it, the schedule's
--- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family, provider and agency.
+-- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family (with its fee of the month), specialist,
+-- provider (with its payment technician) and agency.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
     "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
@@ -1394,15 +1423,7 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAU
     "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0)
-RETURNS TABLE ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" text, "MonthName" text,
-               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
-               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
-               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
-               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
-               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
-               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
-               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
-               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text)
+RETURNS SETOF "rptaTimeSheetDay"
 LANGUAGE sql STABLE AS $$
     WITH t AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
                    "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
@@ -1412,7 +1433,7 @@ LANGUAGE sql STABLE AS $$
                             WHERE sd."ScheduleID" = t."ScheduleID") days
                FROM t)
     SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
-           'Schedule ' || d."ScheduleID", to_char(d."MonthStart", 'MM/YYYY'), to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
+           'Schedule ' || d."ScheduleID", extract(month FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
            NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
            1 = ANY (coalesce(d.days, '{}')), 2 = ANY (coalesce(d.days, '{}')), 3 = ANY (coalesce(d.days, '{}')), 4 = ANY (coalesce(d.days, '{}')),
            5 = ANY (coalesce(d.days, '{}')), 6 = ANY (coalesce(d.days, '{}')), 7 = ANY (coalesce(d.days, '{}')),
@@ -1426,17 +1447,123 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
            CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
            a."AgencyName", a."Address1", a."Phone", a."LogoFile", f."PrimaryFirstName", f."PrimaryLastName", sp."FirstName", sp."LastName",
-           a."City", a."State", a."ZipCode"
+           a."City", a."State", a."ZipCode", sp."Phone", sp."Extension", sp."Email", f."SecondaryFirstName", f."SecondaryLastName",
+           f."PrimaryHomePhone", f."CaseNumber", f."Spanish", u."FirstName", u."LastName", a."AgencyID", a."Address2", a."EmailAddress",
+           extract(dow FROM g)::int + 1, to_char(d."MonthStart", 'FMMonth'), to_char(d."MonthStart", 'YYYY'),
+           extract(year FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth'), d."MonthStart"::timestamp, d."MonthStop"::timestamp,
+           s."StartDate", s."StopDate", s."WeeklyHoursRegular", s."PayActual", s."PayEnrolled", coalesce(s."Memo", '') <> '', cl."ClassName", pg."ProgramID",
+           pg."ProgramName", coalesce(pg."DisplayCode", pg."ProgramCode"), pt."ProviderTypeCode", c."BirthDate", fee."FullTimeFee"::numeric, fee."PartTimeFee"::numeric,
+           p."Address1", p."Address2", p."City", p."State", p."ZipCode", p."Phone", p."City" || ', ' || p."State" || ' ' || p."ZipCode",
+           p."AbsenceCharge", f."PrimaryHomePhone",
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress1" ELSE f."Address1" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress2" ELSE f."Address2" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailCity" ELSE f."City" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailState" ELSE f."State" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END,
+           c."LastName" || ', ' || c."FirstName", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", sp."FirstName" || ' ' || sp."LastName",
+           a."DepartmentPhone", a."DepartmentExtension", a."FaxNumber", pg."DisplayCode", h.variable, s."StopDate", d."MonthStop"::timestamp,
+           extract(month FROM d."MonthStart")::int, extract(year FROM d."MonthStart")::int, h.r[1], h.r[2], h.r[3], h.r[4], h.r[5], h.r[6], h.r[7],
+           h.weekly, s."Premium", c."ConcurrentCare", coalesce(fee."FullTimeFee"::numeric, 0) + coalesce(fee."PartTimeFee"::numeric, 0) > 0,
+           g2."ProgramGroupCode", coalesce(g2."ProgramGroupCode" = 'PDPS', false)
     FROM d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID" JOIN "tblChild" c ON c."ChildID" = d."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = d."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = d."ProviderID"
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = d."ProgramID"
-    LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpProgramGroup" g2 ON g2."ProgramGroupID" = pg."ProgramGroupID" LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
                        WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID" LEFT JOIN "tlkpUser" u ON u."UserID" = p."PaymentTechnician"
+    -- the schedule's hours on each day of the week (1 Sunday ... 7 Saturday), its weekly hours and whether any line is variable
+    LEFT JOIN LATERAL (SELECT array_agg((SELECT coalesce(sum(sd."Hours"), 0) FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
+                                         WHERE sd."ScheduleID" = s."ScheduleID" AND dd."DayID" = w) ORDER BY w) r,
+                              (SELECT coalesce(bool_or(sd."Variable"), false) FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = s."ScheduleID") variable,
+                              s."WeeklyHoursRegular" weekly
+                       FROM generate_series(1, 7) w) h ON true
+    LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."FamilyFeeEffectiveDate" <= d."MonthStop" LIMIT 1) fee ON true
     CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
     WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
        OR coalesce("criTimeSheetIDStart", 0) <> 0
     ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
+$$;
+
+-- The agencies' own attendance sheets (the layouts that the TimeSheetReportFormat option picks) print the days of the
+-- default sheet: each is srptTimeSheet_Default under the name that its layout's branch calls, with the same criteria.
+DO $$ DECLARE n text; BEGIN
+    FOREACH n IN ARRAY ARRAY['srptTimeSheet_Calendar', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_TALREVANBridge', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_ELRATIA',
+        'srptTimeSheet_Lordavel', 'srptTimeSheet_Beanstalk', 'srptTimeSheet_4CsRenroRio_CenterBased', 'srptTimeSheet_VALSATRO', 'srptTimeSheet_GARLAVIO',
+        'srptTimeSheet_TALNOZO', 'srptTimeSheet_PELRELIA', 'srptTimeSheet_DORVAVAN', 'srptTimeSheet_WelvorixCollege', 'srptTimeSheet_4CsVelvora',
+        'srptTimeSheet_GARBEMEX_DORROVO', 'srptTimeSheet_ValneLix', 'srptTimeSheet_ZenvoTra'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0,
+    "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT * FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") $f$', n);
+    END LOOP;
+END $$;
+
+-- What the agencies' sheets read beside their rows: every agency's logo, the first agency's logo, the sheets' standing
+-- text, and a schedule's rates in the program (columns 5-10: regular rate type, full-time and part-time rate, then the
+-- same for vacation care, which no schedule line keeps apart, so empty).
+CREATE OR REPLACE FUNCTION "srptTimeSheet_AllAgencyLogo"() RETURNS TABLE ("AgencyID" integer, "Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (i."AgencyID") i."AgencyID", i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement_AgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT "Image" FROM "srptTimeSheet_AllAgencyLogo"() LIMIT 1
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Text"() RETURNS TABLE ("TimeSheetText" text) LANGUAGE sql STABLE AS $$
+    SELECT t."TimeSheetText" FROM "tlkpTimeSheetText" t ORDER BY t."TimeSheetTextID"
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Calendar_SchedData"("criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildAge" integer DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ProgramID" integer, "ScheduleDetailID" integer, "Hours" numeric, "WeeklyHours" numeric,
+               "RegRateType" text, "RegFTRate" numeric, "RegPTRate" numeric, "VacRateType" text, "VacFTRate" numeric, "VacPTRate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ScheduleID", d."ProgramID", d."ScheduleDetailID", d."Hours", d."WeeklyHours", r."RateType", d."FullTimeRate", d."PartTimeRate",
+           NULL::text, NULL::numeric, NULL::numeric
+    FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" r ON r."RateTypeID" = d."RateTypeID"
+    WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
+    ORDER BY d."ScheduleDetailID"
+$$;
+
+-- The attendance sheets as a text export: one row per sheet (each value goes on a line of its own), from the sheets that
+-- the default layout prints.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Export"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("Barcode" text, "MonthName" text, "ChildID" integer, "ChildName" text, "FamilyName" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAddress" text, "ProviderCityStateZip" text, "ProgramCode" text, "AgencyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (x."ProviderID", x."SortByLastName", x."SortByFirstName", x."ChildLastName", x."ChildFirstName", x."ScheduleID", x."ScheduleMonth")
+           x."Barcode", x."MonthName", x."ChildID", x."ChildLastName" || ', ' || x."ChildFirstName", x."FamilyLastName" || ', ' || x."FamilyFirstName",
+           x."ProviderID", x."ProviderName", x."ProviderAddress1", x."ProviderCity" || ', ' || x."ProviderState" || ' ' || x."ProviderZipCode",
+           x."ProgramCode", x."AgencyName"
+    FROM "srptTimeSheet_Default"(
+        "criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates",
+        "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites",
+        "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter",
+        "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID",
+        "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress",
+        "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory",
+        "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless",
+        "criProgramGroupID") x
+    ORDER BY x."ProviderID", x."SortByLastName", x."SortByFirstName", x."ChildLastName", x."ChildFirstName", x."ScheduleID", x."ScheduleMonth"
 $$;
 
 -- The number of attendance sheets the criteria select (the screen's count before printing).
