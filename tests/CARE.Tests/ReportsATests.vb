@@ -160,6 +160,29 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub J108_AgencyLayoutsAndTextExport()
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/02/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
+        Dim before = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'")
+        Try
+            ' LanneNia, Beanstalk, Lordavel (a row a sheet), TALREVAN's bridge sheet, daily by classroom, weekly by classroom.
+            For Each layout In {"8", "17", "10", "2", "13", "40"}
+                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '" & layout & "')")
+                Dim file = Report("/Reports/AttendanceSheetReport/DisplayReport", criteria.Concat({"TALREVANFormat", "57"}).ToArray())
+                Assert.True(file.StartsWith("%PDF") AndAlso file.Contains("Kid" & T), "format " & layout & ": " & file.Substring(0, Math.Min(file.Length, 400)))
+            Next
+            ' QUADELIO's text export: each sheet's values a line each, upper case, a form feed after each of the two sheets.
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '9' WHERE ""OptionName"" = 'TimeSheetReportFormat'")
+            Dim text = Report("/Reports/AttendanceSheetReport/DisplayReport", criteria.Concat({"Export", "true"}).ToArray())
+            Assert.Contains(vbLf & ("Kid" & T & ", Kim").ToUpper() & vbLf, text.Replace(vbCr, ""))
+            Assert.Equal(2, text.Count(Function(c) c = vbFormFeed))
+            Assert.Contains("APRIL 2026", text)
+        Finally
+            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'" &
+                If(before Is Nothing, "", "; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '" & before.ToString() & "')"))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J111_AuditLog()
         AssertPdf(Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026"),
                   "Changed " & T)

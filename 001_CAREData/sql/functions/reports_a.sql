@@ -1404,7 +1404,20 @@ DO $$ BEGIN
     "AgencyFaxNumber" text, "DisplayCode" text, "Variable" boolean, "SchedStopDate" timestamp, "AttStopDate" timestamp,
     "ReportMonthPart" integer, "ReportYearPart" integer, "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric,
     "rThuHours" numeric, "rFriHours" numeric, "rSatHours" numeric, "rWeeklyHours" numeric, "Premium" boolean, "ConcurrentCare" boolean,
-    "HasFees" boolean, "ProgramGroupCode" text, "IsPDPSProgramGroup" boolean);
+    "HasFees" boolean, "ProgramGroupCode" text, "IsPDPSProgramGroup" boolean,
+    "CalendarDate1" timestamp, "CalendarDate2" timestamp, "CalendarDate3" timestamp, "CalendarDate4" timestamp, "CalendarDate5" timestamp,
+    "CalendarDate6" timestamp, "CalendarDate7" timestamp, "CalendarDate8" timestamp, "CalendarDate9" timestamp, "CalendarDate10" timestamp,
+    "CalendarDate11" timestamp, "CalendarDate12" timestamp, "CalendarDate13" timestamp, "CalendarDate14" timestamp, "CalendarDate15" timestamp,
+    "CalendarDate16" timestamp, "CalendarDate17" timestamp, "CalendarDate18" timestamp, "CalendarDate19" timestamp, "CalendarDate20" timestamp,
+    "CalendarDate21" timestamp, "CalendarDate22" timestamp, "CalendarDate23" timestamp, "CalendarDate24" timestamp, "CalendarDate25" timestamp,
+    "CalendarDate26" timestamp, "CalendarDate27" timestamp, "CalendarDate28" timestamp, "CalendarDate29" timestamp, "CalendarDate30" timestamp,
+    "CalendarDate31" timestamp,
+    "HasService1" integer, "HasService2" integer, "HasService3" integer, "HasService4" integer, "HasService5" integer, "HasService6" integer,
+    "HasService7" integer, "HasService8" integer, "HasService9" integer, "HasService10" integer, "HasService11" integer, "HasService12" integer,
+    "HasService13" integer, "HasService14" integer, "HasService15" integer, "HasService16" integer, "HasService17" integer, "HasService18"
+    integer, "HasService19" integer, "HasService20" integer, "HasService21" integer, "HasService22" integer, "HasService23" integer,
+    "HasService24" integer, "HasService25" integer, "HasService26" integer, "HasService27" integer, "HasService28" integer, "HasService29"
+    integer, "HasService30" integer, "HasService31" integer);
     END IF;
 END $$;
 
@@ -1464,7 +1477,13 @@ LANGUAGE sql STABLE AS $$
            a."DepartmentPhone", a."DepartmentExtension", a."FaxNumber", pg."DisplayCode", h.variable, s."StopDate", d."MonthStop"::timestamp,
            extract(month FROM d."MonthStart")::int, extract(year FROM d."MonthStart")::int, h.r[1], h.r[2], h.r[3], h.r[4], h.r[5], h.r[6], h.r[7],
            h.weekly, s."Premium", c."ConcurrentCare", coalesce(fee."FullTimeFee"::numeric, 0) + coalesce(fee."PartTimeFee"::numeric, 0) > 0,
-           g2."ProgramGroupCode", coalesce(g2."ProgramGroupCode" = 'PDPS', false)
+           g2."ProgramGroupCode", coalesce(g2."ProgramGroupCode" = 'PDPS', false),
+           m.cal[1], m.cal[2], m.cal[3], m.cal[4], m.cal[5], m.cal[6], m.cal[7], m.cal[8], m.cal[9], m.cal[10], m.cal[11], m.cal[12],
+           m.cal[13], m.cal[14], m.cal[15], m.cal[16], m.cal[17], m.cal[18], m.cal[19], m.cal[20], m.cal[21], m.cal[22], m.cal[23],
+           m.cal[24], m.cal[25], m.cal[26], m.cal[27], m.cal[28], m.cal[29], m.cal[30], m.cal[31],
+           m.hs[1], m.hs[2], m.hs[3], m.hs[4], m.hs[5], m.hs[6], m.hs[7], m.hs[8], m.hs[9], m.hs[10], m.hs[11], m.hs[12], m.hs[13], m.hs[14],
+           m.hs[15], m.hs[16], m.hs[17], m.hs[18], m.hs[19], m.hs[20], m.hs[21], m.hs[22], m.hs[23], m.hs[24], m.hs[25], m.hs[26], m.hs[27],
+           m.hs[28], m.hs[29], m.hs[30], m.hs[31]
     FROM d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID" JOIN "tblChild" c ON c."ChildID" = d."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = d."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = d."ProviderID"
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = d."ProgramID"
@@ -1479,6 +1498,11 @@ LANGUAGE sql STABLE AS $$
                               s."WeeklyHoursRegular" weekly
                        FROM generate_series(1, 7) w) h ON true
     LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."FamilyFeeEffectiveDate" <= d."MonthStop" LIMIT 1) fee ON true
+    -- the sheet's month laid out by day of the month (empty past its end) with whether the schedule covers each day
+    CROSS JOIN LATERAL (SELECT array_agg(CASE WHEN x <= d."MonthStop" THEN x::timestamp END ORDER BY x) cal,
+                               array_agg(CASE WHEN x <= d."MonthStop" THEN (NOT coalesce("criBlank", false) AND x BETWEEN s."StartDate"::date
+                                              AND coalesce(s."StopDate", 'infinity')::date)::int END ORDER BY x) hs
+                        FROM generate_series(d."MonthStart", d."MonthStart" + 30, interval '1 day') x) m
     CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
     WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
        OR coalesce("criTimeSheetIDStart", 0) <> 0
@@ -1486,7 +1510,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The agencies' own attendance sheets (the layouts that the TimeSheetReportFormat option picks) print the days of the
--- default sheet: each is srptTimeSheet_Default under the name that its layout's branch calls, with the same criteria.
+-- default sheet: each is srptTimeSheet_Default under the name that its layout's branch calls, with the same criteria
+-- (one row a sheet, its first day, for the layouts that lay the month out by day of the month).
 DO $$ DECLARE n text; BEGIN
     FOREACH n IN ARRAY ARRAY['srptTimeSheet_Calendar', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_TALREVANBridge', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_ELRATIA',
         'srptTimeSheet_Lordavel', 'srptTimeSheet_Beanstalk', 'srptTimeSheet_4CsRenroRio_CenterBased', 'srptTimeSheet_VALSATRO', 'srptTimeSheet_GARLAVIO',
@@ -1505,7 +1530,8 @@ DO $$ DECLARE n text; BEGIN
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0,
     "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
-RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT * FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") $f$', n);
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT * FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") x WHERE %s $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix')
+            THEN 'x."CalendarDate" = date_trunc(''month'', x."CalendarDate")' ELSE 'true' END);
     END LOOP;
 END $$;
 
@@ -1531,6 +1557,89 @@ LANGUAGE sql STABLE AS $$
     FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" r ON r."RateTypeID" = d."RateTypeID"
     WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
     ORDER BY d."ScheduleDetailID"
+$$;
+
+DO $$ BEGIN
+    IF to_regtype('"rptaClassroomDay"') IS NULL THEN
+        CREATE TYPE "rptaClassroomDay" AS ("CalendarDate" timestamp, "ReportDate" timestamp, "ProviderID" integer, "ProviderName" text, "Address1" text, "Address2" text, "City" text,
+    "State" text, "ZipCode" text, "Phone" text, "ClassroomID" integer, "ClassName" text, "MaximumEnrollment" integer, "CurrentEnrollment" bigint,
+    "TeacherFirstName" text, "TeacherLastName" text, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "StartTime" timestamp,
+    "StopTime" timestamp, "AgencyName" text);
+    END IF;
+END $$;
+
+-- Classroom attendance sheets: each child with a schedule in a classroom of the provider on each day of the period, with
+-- the classroom's primary teacher, its capacity and children that day, the schedule's hours, the provider's main or
+-- mailing address (PrintAddress 1/2) and the agency (or the family's specialist's agency when SpecialistBased).
+CREATE OR REPLACE FUNCTION "rptaClassroomDays"(ps timestamp, pe timestamp, div integer, prov integer, cls integer, addr integer, famspec boolean, agency integer)
+RETURNS SETOF "rptaClassroomDay"
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT g::timestamp d, s."ScheduleID", s."ChildID", s."ClassroomID", s."ProviderID", f."FamilyID"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        CROSS JOIN generate_series(ps::date, coalesce(pe, ps)::date, interval '1 day') g
+        WHERE g BETWEEN s."StartDate" AND coalesce(s."StopDate", 'infinity') AND s."ClassroomID" IS NOT NULL
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls))
+    SELECT k.d, k.d, p."ProviderID", p."ProviderName",
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress2" ELSE p."Address2" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END, p."Phone",
+           cl."ClassroomID", cl."ClassName", cl."MaximumEnrollment"::int,
+           (SELECT count(DISTINCT y."ChildID") FROM k y WHERE y."ClassroomID" = k."ClassroomID" AND y.d = k.d), t."FirstName", t."LastName",
+           c."ChildID", c."FirstName", c."LastName",
+           (SELECT min(sd."StartTime") FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = k."ScheduleID"),
+           (SELECT max(sd."StopTime") FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = k."ScheduleID"),
+           coalesce((SELECT a."AgencyName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp USING ("SpecialistID") JOIN "tblAgency" a ON a."AgencyID" = sp."AgencyID"
+                     WHERE coalesce(famspec, false) AND fs."FamilyID" = k."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+                    (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" = agency DESC, a."AgencyID" LIMIT 1))
+    FROM k JOIN "tblProvider" p ON p."ProviderID" = k."ProviderID" JOIN "tblClassroom" cl ON cl."ClassroomID" = k."ClassroomID"
+    JOIN "tblChild" c ON c."ChildID" = k."ChildID"
+    LEFT JOIN LATERAL (SELECT x.* FROM "tblClassroomTeacher" x WHERE x."ClassroomID" = cl."ClassroomID" AND coalesce(x."StartDate", k.d) <= k.d
+                       AND coalesce(x."StopDate", k.d) >= k.d ORDER BY x."PrimaryTeacher" DESC, x."ClassroomTeacherID" LIMIT 1) t ON true
+    ORDER BY p."ProviderName", cl."ClassName", k.d, c."LastName", c."FirstName"
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_DailyByClassroom"("criDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criDate", "criDate", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_CCC"("criDivisionID" integer DEFAULT 0, "criDateFrom" timestamp DEFAULT NULL,
+    "criDateTo" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criDateFrom", "criDateTo", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_GARMEZA"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+-- A classroom's weekly sheet: each child's week (Monday to Friday, dates as text) with its scheduled times each day.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Welvorix_Weekly"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAgencyID" integer DEFAULT 1)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "AgencyName" text, "ClassroomName" text, "ChildID" integer, "ChildName" text,
+               "WeekStart" timestamp, "WeekStop" timestamp, "Monday" text, "Tuesday" text, "Wednesday" text, "Thursday" text, "Friday" text,
+               "MondayStart" timestamp, "MondayStop" timestamp, "TuesdayStart" timestamp, "TuesdayStop" timestamp, "WednesdayStart" timestamp,
+               "WednesdayStop" timestamp, "ThursdayStart" timestamp, "ThursdayStop" timestamp, "FridayStart" timestamp, "FridayStop" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (SELECT x.*, date_trunc('week', x."CalendarDate") w, extract(isodow FROM x."CalendarDate") dow
+               FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", 1, false, "criAgencyID") x)
+    SELECT d."ProviderID", min(d."ProviderName"), min(d."AgencyName"), min(d."ClassName"), d."ChildID", min(d."ChildLastName" || ', ' || d."ChildFirstName"),
+           d.w, d.w + interval '4 days', to_char(d.w, 'MM/DD/YYYY'), to_char(d.w + interval '1 day', 'MM/DD/YYYY'),
+           to_char(d.w + interval '2 days', 'MM/DD/YYYY'), to_char(d.w + interval '3 days', 'MM/DD/YYYY'), to_char(d.w + interval '4 days', 'MM/DD/YYYY'),
+           min(d."StartTime") FILTER (WHERE dow = 1), max(d."StopTime") FILTER (WHERE dow = 1), min(d."StartTime") FILTER (WHERE dow = 2),
+           max(d."StopTime") FILTER (WHERE dow = 2), min(d."StartTime") FILTER (WHERE dow = 3), max(d."StopTime") FILTER (WHERE dow = 3),
+           min(d."StartTime") FILTER (WHERE dow = 4), max(d."StopTime") FILTER (WHERE dow = 4), min(d."StartTime") FILTER (WHERE dow = 5),
+           max(d."StopTime") FILTER (WHERE dow = 5)
+    FROM d WHERE d.dow <= 5 GROUP BY d."ProviderID", d."ClassroomID", d."ChildID", d.w ORDER BY 2, 4, d.w, 6
 $$;
 
 -- The attendance sheets as a text export: one row per sheet (each value goes on a line of its own), from the sheets that
