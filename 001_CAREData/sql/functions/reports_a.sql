@@ -970,28 +970,61 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The CalWORKs caseload report: per stage the children served in the month, the new ones (no payment in the twelve
--- months before), the payments, and the families moved to Stage 3 in the month.
+-- months before), the payments and the child months they pay for, the care by a secondary provider (a schedule that
+-- is not the child's primary one), the Stage 2 children whose 24 months run out in the month and each of the next 23
+-- (Month1-24), the children moved to Stage 3 in the month, and those who will move in each of the next twelve (by their
+-- Stage 3 date, else the end of their 24 months in Stage 2).
+-- No column marks CAPP emergency care, so its lines stay 0.
 CREATE OR REPLACE FUNCTION "srptCalWORKsCaseload"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criIncludeChildrenOnLOA" boolean DEFAULT false, "criLimitByChildTermDate" boolean DEFAULT false,
     "criLimitByFamilyTermDate" boolean DEFAULT false, "criRequireActiveSchedule" boolean DEFAULT false, "criDataSource" integer DEFAULT 0)
 RETURNS TABLE ("ReportYear" integer, "ReportMonth" text, "Stage2ServicesCurrent" bigint, "Stage2ServicesNewCurrent" bigint,
-               "TotalStage2Payments" numeric, "TotalChildMonthsStage2" bigint, "Stage3ServicesCurrent" bigint, "Stage3ServicesNewCurrent" bigint,
+               "Stage2NonTransferFromStage1Current" bigint, "TotalStage2Payments" numeric, "TotalChildMonthsStage2" bigint,
+               "Stage3ServicesCurrent" bigint, "Stage3ServicesNewCurrent" bigint, "Stage1TransferToState3" bigint,
                "TotalStage3Payments" numeric, "TotalChildMonthsStage3" bigint, "CAPPServicesCurrent" bigint, "CAPPServicesNewCurrent" bigint,
-               "TotalCAPPPayments" numeric, "TotalChildMonthsCAPP" bigint, "TransferToStage3" bigint)
+               "TotalCAPPPayments" numeric, "TotalChildMonthsCAPP" bigint, "CAPPEmergencyServicesCurrent" bigint,
+               "TotalCAPPEmergencyPayments" numeric, "TotalChildMonthsCAPPEmergency" bigint, "CAPPEmergencyTransferToRegular" bigint,
+               "Stage2SecondaryProviderChildCount" bigint, "Stage2SecondaryProviderDayCount" bigint, "Stage2SecondaryProviderPaymentAmount" numeric,
+               "Stage3SecondaryProviderChildCount" bigint, "Stage3SecondaryProviderDayCount" bigint, "Stage3SecondaryProviderPaymentAmount" numeric,
+               "CAPPSecondaryProviderChildCount" bigint, "CAPPSecondaryProviderDayCount" bigint, "CAPPSecondaryProviderPaymentAmount" numeric,
+               "Month1" bigint, "Month2" bigint, "Month3" bigint, "Month4" bigint, "Month5" bigint, "Month6" bigint, "Month7" bigint, "Month8" bigint, "Month9" bigint, "Month10" bigint, "Month11" bigint, "Month12" bigint, "Month13" bigint, "Month14" bigint, "Month15" bigint, "Month16" bigint, "Month17" bigint, "Month18" bigint, "Month19" bigint, "Month20" bigint, "Month21" bigint, "Month22" bigint, "Month23" bigint, "Month24" bigint, "TransferToStage3" bigint, "TransferToStage3Jul" bigint, "TransferToStage3Aug" bigint, "TransferToStage3Sep" bigint, "TransferToStage3Oct" bigint, "TransferToStage3Nov" bigint, "TransferToStage3Dec" bigint, "TransferToStage3Jan" bigint, "TransferToStage3Feb" bigint, "TransferToStage3Mar" bigint, "TransferToStage3Apr" bigint, "TransferToStage3May" bigint, "TransferToStage3Jun" bigint, "TotalTransferToStage3" bigint)
 LANGUAGE sql STABLE AS $$
     WITH d AS (SELECT * FROM "srptCalWORKsCaseload_DetailListing"("criStartDate", "criStopDate", "criDivisionID", "criIncludeChildrenOnLOA",
                    "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criRequireActiveSchedule", "criDataSource", NULL)),
-         n AS (SELECT d.*, d."MonthsOfService" = 1 AS new FROM d)
+         n AS (SELECT d.*, d."MonthsOfService" = 1 AS new, f."Stage1Date" IS NOT NULL AS stage1 FROM d JOIN "tblFamily" f USING ("FamilyID")),
+         -- the month's payments to a provider whose schedule for the child is not the primary one
+         s AS (SELECT d."Box", x."ChildID", x."StopDate"::date - x."StartDate"::date + 1 AS days, x."Total"
+               FROM d JOIN "rptaPayments"(CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x ON x."ChildID" = d."ChildID" AND x."ProgramID" = d."ProgramID"
+               WHERE NOT x."Void" AND x."StartDate" BETWEEN "criStartDate" AND "criStopDate"
+                 AND EXISTS (SELECT 1 FROM "tblSchedule" c WHERE c."ChildID" = x."ChildID" AND c."ProviderID" = x."ProviderID" AND NOT c."PrimaryProvider"
+                             AND c."StartDate" <= "criStopDate" AND coalesce(c."StopDate", 'infinity') >= "criStartDate")),
+         k AS (SELECT f."Stage2Date", f."Stage3Date", "rptaCalWORKsStage"(f, "criStartDate") stage, c."ChildID" FROM "tblFamily" f JOIN "tblChild" c USING ("FamilyID")
+               WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (c."TermDate" IS NULL OR c."TermDate" >= "criStartDate")),
+         m AS (SELECT array_agg((SELECT count(*) FROM k WHERE k.stage = 2
+                   AND date_trunc('month', k."Stage2Date" + interval '24 months' - interval '1 day') = "criStartDate" + i * interval '1 month') ORDER BY i) a
+               FROM generate_series(0, 23) i),
+         t AS (SELECT array_agg((SELECT count(*) FROM k WHERE k.stage <> 3
+                   AND date_trunc('month', coalesce(k."Stage3Date", k."Stage2Date" + interval '24 months')) = x) ORDER BY extract(month FROM x)) a
+               FROM generate_series(date_trunc('month', "criStartDate") + interval '1 month', date_trunc('month', "criStartDate") + interval '12 months', interval '1 month') x)
     SELECT extract(year FROM "criStartDate")::int, to_char("criStartDate", 'FMMonth'),
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 1), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 1),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 1 AND new AND NOT stage1),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 1), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 1), 0)::bigint,
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 2), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 2),
+           count(DISTINCT "ChildID") FILTER (WHERE "Box" = 2 AND new AND stage1),
+           coalesce(sum("Total") FILTER (WHERE "Box" = 2), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 2), 0)::bigint,
            count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3), count(DISTINCT "ChildID") FILTER (WHERE "Box" = 3 AND new),
-           coalesce(sum("Total") FILTER (WHERE "Box" = 3), 0), sum("MonthsOfService") FILTER (WHERE "Box" = 3),
-           (SELECT count(*) FROM "tblFamily" f WHERE f."Stage3Date" BETWEEN "criStartDate" AND "criStopDate"
-              AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID"))
-    FROM n
+           coalesce(sum("Total") FILTER (WHERE "Box" = 3), 0), coalesce(sum("MonthsOfService") FILTER (WHERE "Box" = 3), 0)::bigint,
+           0::bigint, 0::numeric, 0::bigint, 0::bigint,
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 1), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 1),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 1),
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 2), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 2),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 2),
+           (SELECT count(DISTINCT s."ChildID") FROM s WHERE s."Box" = 3), (SELECT coalesce(sum(s.days), 0) FROM s WHERE s."Box" = 3),
+           (SELECT coalesce(sum(s."Total"), 0) FROM s WHERE s."Box" = 3),
+           m.a[1], m.a[2], m.a[3], m.a[4], m.a[5], m.a[6], m.a[7], m.a[8], m.a[9], m.a[10], m.a[11], m.a[12], m.a[13], m.a[14], m.a[15], m.a[16], m.a[17], m.a[18], m.a[19], m.a[20], m.a[21], m.a[22], m.a[23], m.a[24],
+           (SELECT count(*) FROM k WHERE k."Stage3Date" BETWEEN "criStartDate" AND "criStopDate"), t.a[7], t.a[8], t.a[9], t.a[10], t.a[11], t.a[12], t.a[1], t.a[2], t.a[3], t.a[4], t.a[5], t.a[6], (SELECT sum(v) FROM unnest(t.a) v)::bigint
+    FROM n, m, t GROUP BY m.a, t.a
 $$;
 
 -- CD-9400 monthly attendance: one row per child with the month's days (hours attended, @ an excused and A an
@@ -1347,8 +1380,50 @@ LANGUAGE sql STABLE AS $$
            AND (coalesce(tsstop, 0) = 0 OR t."TimeSheetID" <= tsstop)))
 $$;
 
+-- The columns of an attendance sheet's day (srptTimeSheet_Default and the agencies' sheets built on it).
+DO $$ BEGIN
+    IF to_regtype('"rptaTimeSheetDay"') IS NULL THEN
+        CREATE TYPE "rptaTimeSheetDay" AS ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" integer, "MonthName" text,
+               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
+               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
+               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
+               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
+               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
+               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "SpecialistPhone" text, "SpecialistExtension" text,
+               "SpecialistEmail" text, "SecondaryParentFirstName" text, "SecondaryParentLastName" text, "FamilyPhone" text, "CaseNumber" text,
+               "SpanishSpeaking" boolean, "AccountantFirstName" text, "AccountantLastName" text, "AgencyID" integer, "AgencyAddress2" text,
+               "AgencyEmail" text, "DayOfWeek" integer, "Month" text, "Year" text, "ScheduleYear" integer, "FullMonthName" text,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleStartDate" timestamp, "ScheduleStopDate" timestamp, "MaxWeeklyHours" numeric,
+               "PayActual" boolean, "PayEnrolled" boolean, "Memo" boolean, "ClassName" text, "ProgramID" integer, "ProgramName" text,
+               "ProgramDisplay" text, "ProviderTypeCode" text, "BirthDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric,
+    "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "Phone" text, "CityStateZip" text,
+    "AbsenceCharge" boolean, "PrimaryHomePhone" text, "FamilyAddress1" text, "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text,
+    "FamilyZipCode" text, "ChildName" text, "FamilyName" text, "SpecialistName" text, "DepartmentPhone" text, "DepartmentExtension" text,
+    "AgencyFaxNumber" text, "DisplayCode" text, "Variable" boolean, "SchedStopDate" timestamp, "AttStopDate" timestamp,
+    "ReportMonthPart" integer, "ReportYearPart" integer, "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric,
+    "rThuHours" numeric, "rFriHours" numeric, "rSatHours" numeric, "rWeeklyHours" numeric, "Premium" boolean, "ConcurrentCare" boolean,
+    "HasFees" boolean, "ProgramGroupCode" text, "IsPDPSProgramGroup" boolean,
+    "CalendarDate1" timestamp, "CalendarDate2" timestamp, "CalendarDate3" timestamp, "CalendarDate4" timestamp, "CalendarDate5" timestamp,
+    "CalendarDate6" timestamp, "CalendarDate7" timestamp, "CalendarDate8" timestamp, "CalendarDate9" timestamp, "CalendarDate10" timestamp,
+    "CalendarDate11" timestamp, "CalendarDate12" timestamp, "CalendarDate13" timestamp, "CalendarDate14" timestamp, "CalendarDate15" timestamp,
+    "CalendarDate16" timestamp, "CalendarDate17" timestamp, "CalendarDate18" timestamp, "CalendarDate19" timestamp, "CalendarDate20" timestamp,
+    "CalendarDate21" timestamp, "CalendarDate22" timestamp, "CalendarDate23" timestamp, "CalendarDate24" timestamp, "CalendarDate25" timestamp,
+    "CalendarDate26" timestamp, "CalendarDate27" timestamp, "CalendarDate28" timestamp, "CalendarDate29" timestamp, "CalendarDate30" timestamp,
+    "CalendarDate31" timestamp,
+    "HasService1" integer, "HasService2" integer, "HasService3" integer, "HasService4" integer, "HasService5" integer, "HasService6" integer,
+    "HasService7" integer, "HasService8" integer, "HasService9" integer, "HasService10" integer, "HasService11" integer, "HasService12" integer,
+    "HasService13" integer, "HasService14" integer, "HasService15" integer, "HasService16" integer, "HasService17" integer, "HasService18"
+    integer, "HasService19" integer, "HasService20" integer, "HasService21" integer, "HasService22" integer, "HasService23" integer,
+    "HasService24" integer, "HasService25" integer, "HasService26" integer, "HasService27" integer, "HasService28" integer, "HasService29"
+    integer, "HasService30" integer, "HasService31" integer);
+    END IF;
+END $$;
+
 -- The default attendance sheet: each day of each sheet's month with whether the schedule covers it, the schedule's
--- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family, provider and agency.
+-- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family (with its fee of the month), specialist,
+-- provider (with its payment technician) and agency.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
     "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
@@ -1361,15 +1436,7 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAU
     "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0)
-RETURNS TABLE ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" text, "MonthName" text,
-               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
-               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
-               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
-               "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
-               "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
-               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
-               "LogoFile" text, "FamilyFirstName" text, "FamilyLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text,
-               "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text)
+RETURNS SETOF "rptaTimeSheetDay"
 LANGUAGE sql STABLE AS $$
     WITH t AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
                    "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
@@ -1379,7 +1446,7 @@ LANGUAGE sql STABLE AS $$
                             WHERE sd."ScheduleID" = t."ScheduleID") days
                FROM t)
     SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
-           'Schedule ' || d."ScheduleID", to_char(d."MonthStart", 'MM/YYYY'), to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
+           'Schedule ' || d."ScheduleID", extract(month FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
            NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
            1 = ANY (coalesce(d.days, '{}')), 2 = ANY (coalesce(d.days, '{}')), 3 = ANY (coalesce(d.days, '{}')), 4 = ANY (coalesce(d.days, '{}')),
            5 = ANY (coalesce(d.days, '{}')), 6 = ANY (coalesce(d.days, '{}')), 7 = ANY (coalesce(d.days, '{}')),
@@ -1393,17 +1460,219 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
            CASE WHEN "criProviderAddress" = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END,
            a."AgencyName", a."Address1", a."Phone", a."LogoFile", f."PrimaryFirstName", f."PrimaryLastName", sp."FirstName", sp."LastName",
-           a."City", a."State", a."ZipCode"
+           a."City", a."State", a."ZipCode", sp."Phone", sp."Extension", sp."Email", f."SecondaryFirstName", f."SecondaryLastName",
+           f."PrimaryHomePhone", f."CaseNumber", f."Spanish", u."FirstName", u."LastName", a."AgencyID", a."Address2", a."EmailAddress",
+           extract(dow FROM g)::int + 1, to_char(d."MonthStart", 'FMMonth'), to_char(d."MonthStart", 'YYYY'),
+           extract(year FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth'), d."MonthStart"::timestamp, d."MonthStop"::timestamp,
+           s."StartDate", s."StopDate", s."WeeklyHoursRegular", s."PayActual", s."PayEnrolled", coalesce(s."Memo", '') <> '', cl."ClassName", pg."ProgramID",
+           pg."ProgramName", coalesce(pg."DisplayCode", pg."ProgramCode"), pt."ProviderTypeCode", c."BirthDate", fee."FullTimeFee"::numeric, fee."PartTimeFee"::numeric,
+           p."Address1", p."Address2", p."City", p."State", p."ZipCode", p."Phone", p."City" || ', ' || p."State" || ' ' || p."ZipCode",
+           p."AbsenceCharge", f."PrimaryHomePhone",
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress1" ELSE f."Address1" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailAddress2" ELSE f."Address2" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailCity" ELSE f."City" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailState" ELSE f."State" END,
+           CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END,
+           c."LastName" || ', ' || c."FirstName", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", sp."FirstName" || ' ' || sp."LastName",
+           a."DepartmentPhone", a."DepartmentExtension", a."FaxNumber", pg."DisplayCode", h.variable, s."StopDate", d."MonthStop"::timestamp,
+           extract(month FROM d."MonthStart")::int, extract(year FROM d."MonthStart")::int, h.r[1], h.r[2], h.r[3], h.r[4], h.r[5], h.r[6], h.r[7],
+           h.weekly, s."Premium", c."ConcurrentCare", coalesce(fee."FullTimeFee"::numeric, 0) + coalesce(fee."PartTimeFee"::numeric, 0) > 0,
+           g2."ProgramGroupCode", coalesce(g2."ProgramGroupCode" = 'PDPS', false),
+           m.cal[1], m.cal[2], m.cal[3], m.cal[4], m.cal[5], m.cal[6], m.cal[7], m.cal[8], m.cal[9], m.cal[10], m.cal[11], m.cal[12],
+           m.cal[13], m.cal[14], m.cal[15], m.cal[16], m.cal[17], m.cal[18], m.cal[19], m.cal[20], m.cal[21], m.cal[22], m.cal[23],
+           m.cal[24], m.cal[25], m.cal[26], m.cal[27], m.cal[28], m.cal[29], m.cal[30], m.cal[31],
+           m.hs[1], m.hs[2], m.hs[3], m.hs[4], m.hs[5], m.hs[6], m.hs[7], m.hs[8], m.hs[9], m.hs[10], m.hs[11], m.hs[12], m.hs[13], m.hs[14],
+           m.hs[15], m.hs[16], m.hs[17], m.hs[18], m.hs[19], m.hs[20], m.hs[21], m.hs[22], m.hs[23], m.hs[24], m.hs[25], m.hs[26], m.hs[27],
+           m.hs[28], m.hs[29], m.hs[30], m.hs[31]
     FROM d JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID" JOIN "tblChild" c ON c."ChildID" = d."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = d."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = d."ProviderID"
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID" LEFT JOIN "tblProgram" pg ON pg."ProgramID" = d."ProgramID"
-    LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpProgramGroup" g2 ON g2."ProgramGroupID" = pg."ProgramGroupID" LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
                        WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID" LEFT JOIN "tlkpUser" u ON u."UserID" = p."PaymentTechnician"
+    -- the schedule's hours on each day of the week (1 Sunday ... 7 Saturday), its weekly hours and whether any line is variable
+    LEFT JOIN LATERAL (SELECT array_agg((SELECT coalesce(sum(sd."Hours"), 0) FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
+                                         WHERE sd."ScheduleID" = s."ScheduleID" AND dd."DayID" = w) ORDER BY w) r,
+                              (SELECT coalesce(bool_or(sd."Variable"), false) FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = s."ScheduleID") variable,
+                              s."WeeklyHoursRegular" weekly
+                       FROM generate_series(1, 7) w) h ON true
+    LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."FamilyFeeEffectiveDate" <= d."MonthStop" LIMIT 1) fee ON true
+    -- the sheet's month laid out by day of the month (empty past its end) with whether the schedule covers each day
+    CROSS JOIN LATERAL (SELECT array_agg(CASE WHEN x <= d."MonthStop" THEN x::timestamp END ORDER BY x) cal,
+                               array_agg(CASE WHEN x <= d."MonthStop" THEN (NOT coalesce("criBlank", false) AND x BETWEEN s."StartDate"::date
+                                              AND coalesce(s."StopDate", 'infinity')::date)::int END ORDER BY x) hs
+                        FROM generate_series(d."MonthStart", d."MonthStart" + 30, interval '1 day') x) m
     CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
     WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
        OR coalesce("criTimeSheetIDStart", 0) <> 0
     ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
+$$;
+
+-- The agencies' own attendance sheets (the layouts that the TimeSheetReportFormat option picks) print the days of the
+-- default sheet: each is srptTimeSheet_Default under the name that its layout's branch calls, with the same criteria
+-- (one row a sheet, its first day, for the layouts that lay the month out by day of the month).
+DO $$ DECLARE n text; BEGIN
+    FOREACH n IN ARRAY ARRAY['srptTimeSheet_Calendar', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_TALREVANBridge', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_ELRATIA',
+        'srptTimeSheet_Lordavel', 'srptTimeSheet_Beanstalk', 'srptTimeSheet_4CsRenroRio_CenterBased', 'srptTimeSheet_VALSATRO', 'srptTimeSheet_GARLAVIO',
+        'srptTimeSheet_TALNOZO', 'srptTimeSheet_PELRELIA', 'srptTimeSheet_DORVAVAN', 'srptTimeSheet_WelvorixCollege', 'srptTimeSheet_4CsVelvora',
+        'srptTimeSheet_GARBEMEX_DORROVO', 'srptTimeSheet_ValneLix', 'srptTimeSheet_ZenvoTra'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0,
+    "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT * FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") x WHERE %s $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix')
+            THEN 'x."CalendarDate" = date_trunc(''month'', x."CalendarDate")' ELSE 'true' END);
+    END LOOP;
+END $$;
+
+-- What the agencies' sheets read beside their rows: every agency's logo, the first agency's logo, the sheets' standing
+-- text, and a schedule's rates in the program (columns 5-10: regular rate type, full-time and part-time rate, then the
+-- same for vacation care, which no schedule line keeps apart, so empty).
+CREATE OR REPLACE FUNCTION "srptTimeSheet_AllAgencyLogo"() RETURNS TABLE ("AgencyID" integer, "Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (i."AgencyID") i."AgencyID", i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement_AgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT "Image" FROM "srptTimeSheet_AllAgencyLogo"() LIMIT 1
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Text"() RETURNS TABLE ("TimeSheetText" text) LANGUAGE sql STABLE AS $$
+    SELECT t."TimeSheetText" FROM "tlkpTimeSheetText" t ORDER BY t."TimeSheetTextID"
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Calendar_SchedData"("criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildAge" integer DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ProgramID" integer, "ScheduleDetailID" integer, "Hours" numeric, "WeeklyHours" numeric,
+               "RegRateType" text, "RegFTRate" numeric, "RegPTRate" numeric, "VacRateType" text, "VacFTRate" numeric, "VacPTRate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ScheduleID", d."ProgramID", d."ScheduleDetailID", d."Hours", d."WeeklyHours", r."RateType", d."FullTimeRate", d."PartTimeRate",
+           NULL::text, NULL::numeric, NULL::numeric
+    FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" r ON r."RateTypeID" = d."RateTypeID"
+    WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
+    ORDER BY d."ScheduleDetailID"
+$$;
+
+DO $$ BEGIN
+    IF to_regtype('"rptaClassroomDay"') IS NULL THEN
+        CREATE TYPE "rptaClassroomDay" AS ("CalendarDate" timestamp, "ReportDate" timestamp, "ProviderID" integer, "ProviderName" text, "Address1" text, "Address2" text, "City" text,
+    "State" text, "ZipCode" text, "Phone" text, "ClassroomID" integer, "ClassName" text, "MaximumEnrollment" integer, "CurrentEnrollment" bigint,
+    "TeacherFirstName" text, "TeacherLastName" text, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "StartTime" timestamp,
+    "StopTime" timestamp, "AgencyName" text);
+    END IF;
+END $$;
+
+-- Classroom attendance sheets: each child with a schedule in a classroom of the provider on each day of the period, with
+-- the classroom's primary teacher, its capacity and children that day, the schedule's hours, the provider's main or
+-- mailing address (PrintAddress 1/2) and the agency (or the family's specialist's agency when SpecialistBased).
+CREATE OR REPLACE FUNCTION "rptaClassroomDays"(ps timestamp, pe timestamp, div integer, prov integer, cls integer, addr integer, famspec boolean, agency integer)
+RETURNS SETOF "rptaClassroomDay"
+LANGUAGE sql STABLE AS $$
+    WITH k AS (
+        SELECT g::timestamp d, s."ScheduleID", s."ChildID", s."ClassroomID", s."ProviderID", f."FamilyID"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        CROSS JOIN generate_series(ps::date, coalesce(pe, ps)::date, interval '1 day') g
+        WHERE g BETWEEN s."StartDate" AND coalesce(s."StopDate", 'infinity') AND s."ClassroomID" IS NOT NULL
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls))
+    SELECT k.d, k.d, p."ProviderID", p."ProviderName",
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress1" ELSE p."Address1" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailAddress2" ELSE p."Address2" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
+           CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END, p."Phone",
+           cl."ClassroomID", cl."ClassName", cl."MaximumEnrollment"::int,
+           (SELECT count(DISTINCT y."ChildID") FROM k y WHERE y."ClassroomID" = k."ClassroomID" AND y.d = k.d), t."FirstName", t."LastName",
+           c."ChildID", c."FirstName", c."LastName",
+           (SELECT min(sd."StartTime") FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = k."ScheduleID"),
+           (SELECT max(sd."StopTime") FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = k."ScheduleID"),
+           coalesce((SELECT a."AgencyName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp USING ("SpecialistID") JOIN "tblAgency" a ON a."AgencyID" = sp."AgencyID"
+                     WHERE coalesce(famspec, false) AND fs."FamilyID" = k."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
+                    (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" = agency DESC, a."AgencyID" LIMIT 1))
+    FROM k JOIN "tblProvider" p ON p."ProviderID" = k."ProviderID" JOIN "tblClassroom" cl ON cl."ClassroomID" = k."ClassroomID"
+    JOIN "tblChild" c ON c."ChildID" = k."ChildID"
+    LEFT JOIN LATERAL (SELECT x.* FROM "tblClassroomTeacher" x WHERE x."ClassroomID" = cl."ClassroomID" AND coalesce(x."StartDate", k.d) <= k.d
+                       AND coalesce(x."StopDate", k.d) >= k.d ORDER BY x."PrimaryTeacher" DESC, x."ClassroomTeacherID" LIMIT 1) t ON true
+    ORDER BY p."ProviderName", cl."ClassName", k.d, c."LastName", c."FirstName"
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_DailyByClassroom"("criDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criDate", "criDate", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_CCC"("criDivisionID" integer DEFAULT 0, "criDateFrom" timestamp DEFAULT NULL,
+    "criDateTo" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criDateFrom", "criDateTo", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+CREATE OR REPLACE FUNCTION "srptTimeSheet_GARMEZA"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
+    "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
+RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
+                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+$$;
+-- A classroom's weekly sheet: each child's week (Monday to Friday, dates as text) with its scheduled times each day.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Welvorix_Weekly"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criAgencyID" integer DEFAULT 1)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "AgencyName" text, "ClassroomName" text, "ChildID" integer, "ChildName" text,
+               "WeekStart" timestamp, "WeekStop" timestamp, "Monday" text, "Tuesday" text, "Wednesday" text, "Thursday" text, "Friday" text,
+               "MondayStart" timestamp, "MondayStop" timestamp, "TuesdayStart" timestamp, "TuesdayStop" timestamp, "WednesdayStart" timestamp,
+               "WednesdayStop" timestamp, "ThursdayStart" timestamp, "ThursdayStop" timestamp, "FridayStart" timestamp, "FridayStop" timestamp)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (SELECT x.*, date_trunc('week', x."CalendarDate") w, extract(isodow FROM x."CalendarDate") dow
+               FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", 1, false, "criAgencyID") x)
+    SELECT d."ProviderID", min(d."ProviderName"), min(d."AgencyName"), min(d."ClassName"), d."ChildID", min(d."ChildLastName" || ', ' || d."ChildFirstName"),
+           d.w, d.w + interval '4 days', to_char(d.w, 'MM/DD/YYYY'), to_char(d.w + interval '1 day', 'MM/DD/YYYY'),
+           to_char(d.w + interval '2 days', 'MM/DD/YYYY'), to_char(d.w + interval '3 days', 'MM/DD/YYYY'), to_char(d.w + interval '4 days', 'MM/DD/YYYY'),
+           min(d."StartTime") FILTER (WHERE dow = 1), max(d."StopTime") FILTER (WHERE dow = 1), min(d."StartTime") FILTER (WHERE dow = 2),
+           max(d."StopTime") FILTER (WHERE dow = 2), min(d."StartTime") FILTER (WHERE dow = 3), max(d."StopTime") FILTER (WHERE dow = 3),
+           min(d."StartTime") FILTER (WHERE dow = 4), max(d."StopTime") FILTER (WHERE dow = 4), min(d."StartTime") FILTER (WHERE dow = 5),
+           max(d."StopTime") FILTER (WHERE dow = 5)
+    FROM d WHERE d.dow <= 5 GROUP BY d."ProviderID", d."ClassroomID", d."ChildID", d.w ORDER BY 2, 4, d.w, 6
+$$;
+
+-- The attendance sheets as a text export: one row per sheet (each value goes on a line of its own), from the sheets that
+-- the default layout prints.
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Export"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criProgramGroupID" integer DEFAULT 0)
+RETURNS TABLE ("Barcode" text, "MonthName" text, "ChildID" integer, "ChildName" text, "FamilyName" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderAddress" text, "ProviderCityStateZip" text, "ProgramCode" text, "AgencyName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (x."ProviderID", x."SortByLastName", x."SortByFirstName", x."ChildLastName", x."ChildFirstName", x."ScheduleID", x."ScheduleMonth")
+           x."Barcode", x."MonthName", x."ChildID", x."ChildLastName" || ', ' || x."ChildFirstName", x."FamilyLastName" || ', ' || x."FamilyFirstName",
+           x."ProviderID", x."ProviderName", x."ProviderAddress1", x."ProviderCity" || ', ' || x."ProviderState" || ' ' || x."ProviderZipCode",
+           x."ProgramCode", x."AgencyName"
+    FROM "srptTimeSheet_Default"(
+        "criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates",
+        "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites",
+        "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter",
+        "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID",
+        "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress",
+        "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory",
+        "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless",
+        "criProgramGroupID") x
+    ORDER BY x."ProviderID", x."SortByLastName", x."SortByFirstName", x."ChildLastName", x."ChildFirstName", x."ScheduleID", x."ScheduleMonth"
 $$;
 
 -- The number of attendance sheets the criteria select (the screen's count before printing). A table, so that it is planned
