@@ -1,7 +1,7 @@
 -- Rows for the report tests of ReportsBTests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
 -- certificate status on the schedule, a family note, an enhanced referral, an evening schedule line, an emergency
 -- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, a saved
--- certificate of the schedule, the child's CD-9608 transfer, and the
+-- certificate of the schedule (a fixed fee, a document it asks for, the family's fee type), the child's CD-9608 transfer, and the
 -- agency's options that the CDD-801A and certificate reports read, where it has none (standard certificate layout,
 -- no barcode, no RMR or co-payment memo).
 DO $$
@@ -61,5 +61,14 @@ BEGIN
     FROM (VALUES ('801ASMI', '85'), ('CertificateFormat', '1'), ('ProviderNOAFormat', '0'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
                  ('CertificateBarcode', 'False'), ('ReportTitle', '0'), ('CertificateHideScheduleStop', 'False')) o(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" x WHERE x."OptionName" = o.n);
+    INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility",
+        "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 0, false, false, false);
+    INSERT INTO "tblScheduleFee" ("ScheduleFeeID", "ScheduleID", "FeeDescription", "FeeAmount", "FeeDate", "AppliesTo", "Recurrence", "PaidByParent")
+    VALUES ((SELECT coalesce(max("ScheduleFeeID"), 0) + 1 FROM "tblScheduleFee"), sch, 'Registration __T__', 25, '2026-03-01', 0, 0, false);
+    INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocumentID", "ProviderRequiredDocumentCode", "ProviderRequiredDocument")
+    VALUES ((SELECT coalesce(max("ProviderRequiredDocumentID"), 0) + 1 FROM "tlkpProviderRequiredDocument"), 'L', 'License __T__');
+    INSERT INTO "tlnkProviderNOARequiredDocument" ("ProviderNOARequiredDocumentID", "CertificateID", "ProviderRequiredDocumentID")
+    SELECT coalesce(max("ProviderNOARequiredDocumentID"), 0) + 1, cert, (SELECT max("ProviderRequiredDocumentID") FROM "tlkpProviderRequiredDocument")
+    FROM "tlnkProviderNOARequiredDocument";
     UPDATE "tblChild" SET "CD9608OnFile" = true, "CD9608Transfer" = 1, "CD9608EstimatedMonthlySavings" = 321.5 WHERE "ChildID" = kid;
 END $$;

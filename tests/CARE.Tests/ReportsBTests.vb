@@ -65,9 +65,6 @@ Public Class ReportsBTests
     <InlineData("ChildEmergencyContactReport/DisplayReport_Info", "ChildID={Kid}&OtherReason=x&Time=10", "Kid{T}|Grandma {T}|Dr {T}")>
     <InlineData("FamilyFeeHistoryReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&Void=false&DataSource=false", "Fee {T}|Receipt {T}|-40.0000|110.0000")>
     <InlineData("FamilyFeeActivityStatementReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&LimitToProgram=false&StartDate=2/1/2026&StopDate=2/28/2026", "Balance forward|Receipt {T}|150.0000|40.0000|110.0000")>
-    <InlineData("FamilyFeeAdjustmentReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=3/31/2026&Variable=2", "Kid{T}, Kim|Full {T}|Part {T}|95.2500|-54.7500")>
-    <InlineData("FamilyFeeAdjustmentReport/PrintExceptionReport", "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=3/31/2026&Variable=2", "Fam{T}, Pat|Kid{T}, Kim")>
-    <InlineData("FamilyFeeDuplicateReport/DisplayFamilyFeeDuplicateReport", "DivisionID=1&FamilyID={Fam}&PreviouslyBilled=2", "Billed|Entry|1/15/2026|Kim Kid{T}")>
     <InlineData("EnrollmentActivityReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&StartDate=1/1/2026&StopDate=3/31/2026", "Provider {T}|Program {T}")>
     <InlineData("FamilyCountReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SingleParent=2&ActiveFamily=2&NeedStatus=0&GroupBy=1&ReportFormat=2&ScheduleDateFrom=1/1/2026&ScheduleDateTo=12/31/2026", "Town{T}|Provider {T}|Kid{T}, Kim|Program {T}")>
     <InlineData("FamilyContactStatusReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&GroupBy=1&ReferralDateFrom=1/1/2026&ReferralDateTo=12/31/2026", "Pat Fam{T}|Sam Spec{T}|9")>
@@ -117,6 +114,29 @@ Public Class ReportsBTests
         Assert.Contains("""Success""", Report("/Reports/CertificateReport/SaveSignature", "ReportID=" & certificate & "&Signature=iVBORw0KGgo" & T))
         Assert.Equal("iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tcertCertificateImage"" WHERE ""CertificateID"" = " & certificate))
         Assert.Contains("You must enter an effective date.", Report("/Reports/CertificateReport/PrintFamilyCertificate", "DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1"))
+    End Sub
+
+    <Fact>
+    Public Sub J125_SavedCertificatePrintsAsEachTypeOfTheForm()
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Assert.Contains("name=""CertificateType""", Site.GetPage("/Reports/CertificateReport"))
+        For Each type In {"2:Kim Kid{T}|Payee {T}|31.5000", "3:Pat Fam{T}|Payee {T}|31.5000", "0:Kim Kid{T}|Provider {T}|Friday|$25.00",
+                          "1:Provider {T}|Kim Kid{T}|Pat Fam{T}", "7:Provider {T}|Pat Fam{T}|Town{T}", "10:License {T}|Kim Kid{T}|Sam Spec{T}"}
+            AssertPdf(Report("/Reports/CertificateReport/PrintCertificate", "CertificateID=" & certificate & "&CertificateType=" & type.Split(":"c)(0) &
+                             "&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1"), type.Split(":"c)(1))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J148_J149_FeeScreensPrintTheirReports()
+        Dim criteria = "DivisionID=1&FamilyID={Fam}&ChildID=&ProgramID=&SpecialistID=&ProviderID=&StartDate=01/01/2026&StopDate=03/31/2026"
+        For Each button In {"FamilyFeeAdjustment:Print summary:&ProgramGroupID=&Variable=0&TransactionDate=03/31/2026:Kid{T}, Kim|Full {T}|Part {T}|95.2500|-54.7500",
+                            "FamilyFeeAdjustment:Print exceptions:&ProgramGroupID=&Variable=0&TransactionDate=03/31/2026:Fam{T}, Pat|Kid{T}, Kim",
+                            "FamilyFeeEntry:Print duplicates:&PreviouslyBilled=2:Billed|Entry|1/15/2026|Kim Kid{T}"}
+            Dim b = button.Split(":"c)
+            Dim action = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/FamilyFee/" & b(0)), "formaction=""([^""]+)"">" & b(1)).Groups(1).Value
+            AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, action, Fill(criteria & b(2)))), b(3))
+        Next
     End Sub
 
     <Fact>

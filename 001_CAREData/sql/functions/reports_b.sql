@@ -1494,7 +1494,9 @@ DO $$ BEGIN
             "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
             "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
             "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text);
+            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text, "ChildName" text);
+    ELSIF NOT EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = '"rptbCertificateLine"'::regclass AND attname = 'ChildName') THEN
+        ALTER TYPE "rptbCertificateLine" ADD ATTRIBUTE "ChildName" text;
     END IF;
 END $$;
 
@@ -1523,7 +1525,8 @@ LANGUAGE sql STABLE AS $$
            pr."Address1", pr."Address2", pr."City", pr."State", pr."ZipCode", sp."FirstName" || ' ' || sp."LastName", sp."LastName", sp."FirstName",
            a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Extension",
            (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = cert AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1),
-           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text
+           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text,
+           c."FirstName" || ' ' || c."LastName"
     FROM "tblSchedule" s
     JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     JOIN "tblChild" c ON c."ChildID" = s."ChildID"
@@ -1595,4 +1598,167 @@ LANGUAGE sql STABLE AS $$
     SELECT x."FullTimeRate", x."StartDate", false FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x
     JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
     WHERE d."FixedFee" AND ("criEffectiveDate" IS NULL OR x."StopDate" IS NULL OR x."StopDate" >= "criEffectiveDate")
+$$;
+
+-- J125: the schedules a certificate prints: its own (tcertSchedule) with criCertificateID, else the schedules of the
+-- division, family, child and provider criteria (0 or none for all); with the certificate's effective date, notes, creation
+-- date and signature (the captured image, base64 in tcertCertificateImage).
+CREATE OR REPLACE FUNCTION "rptbCertificateSchedules"(cert double precision, div double precision, fam double precision,
+    kid double precision, prov double precision)
+RETURNS TABLE ("ScheduleID" integer, "CertificateID" integer, "EffectiveDate" timestamp, "Notes" text, "CreationDate" timestamp, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", t."CertificateID", t."EffectiveDate", t."Notes", t."CreationDate",
+           (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = t."CertificateID" AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1)
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tcertCertificate" t ON t."CertificateID" = cert
+    WHERE (coalesce(cert, 0) = 0 OR s."ScheduleID" IN (SELECT x."ScheduleID" FROM "tcertSchedule" x WHERE x."CertificateID" = cert))
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid)
+      AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+$$;
+
+-- The provider's notice of action for a certificate's schedules: a line per day of the regular schedule (payment type
+-- 01) beside the same line number of the vacation schedule (02) and of the schedule's fixed fees (tblScheduleFee, with
+-- their total), under the child, family, provider, program and agency.
+CREATE OR REPLACE FUNCTION "srptProviderNOA"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "FamilyID" integer, "FamilyName" text, "SecondaryFamilyName" text,
+               "ProviderID" integer, "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text,
+               "ProgramName" text, "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp, "RegRateType" text,
+               "RegFullTimeRate" numeric, "RegPartTimeRate" numeric, "RegWeeklyHours" numeric, "VacationWeekDay" text, "VacationStartTime" timestamp,
+               "VacationStopTime" timestamp, "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "VacWeeklyHours" numeric,
+               "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text, "FeeTotal" numeric, "NoFixedFees" boolean,
+               "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text,
+               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    WITH cs AS (SELECT * FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID")),
+    days AS (
+        SELECT d."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' vac, to_char(date '2023-01-01' + g - 1, 'FMDay') wd, d."StartTime",
+               d."StopTime", rt."RateType", d."FullTimeRate", d."PartTimeRate",
+               row_number() OVER (PARTITION BY d."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY g, d."StartTime", d."ScheduleDetailID") n
+        FROM "tblScheduleDetail" d
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+        CROSS JOIN generate_series(1, 7) g
+        WHERE d."ScheduleID" IN (SELECT "ScheduleID" FROM cs) AND (g IN (1, 7)) = d."Weekend" AND NOT coalesce(d."FixedFee", false)),
+    fees AS (
+        SELECT f."ScheduleID", f."FeeDescription", f."FeeDate", f."FeeAmount", ft."FixedFeeType",
+               row_number() OVER (PARTITION BY f."ScheduleID" ORDER BY f."FeeDate", f."ScheduleFeeID") n
+        FROM "tblScheduleFee" f LEFT JOIN "tlkpFixedFeeType" ft ON ft."FixedFeeTypeID" = f."FixedFeeTypeID"
+        WHERE f."ScheduleID" IN (SELECT "ScheduleID" FROM cs)),
+    lines AS (SELECT "ScheduleID", n FROM days UNION SELECT "ScheduleID", n FROM fees UNION SELECT "ScheduleID", 1 FROM cs)
+    SELECT s."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
+           nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''), p."ProviderID", p."ProviderName", ty."ProviderType",
+           p."Address1", p."Address2", p."City", p."State", p."ZipCode", s."StartDate", coalesce(cs."EffectiveDate", s."StartDate"), cs."CreationDate",
+           cs."Notes", (("rptbScheduleProgram"(s."ScheduleID"))."ProgramName"), r.wd, r."StartTime", r."StopTime", r."RateType", r."FullTimeRate",
+           r."PartTimeRate", s."WeeklyHoursRegular", v.wd, v."StartTime", v."StopTime", v."RateType", v."FullTimeRate", v."PartTimeRate",
+           s."WeeklyHoursVacation", fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType",
+           (SELECT sum(x."FeeAmount") FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
+           NOT EXISTS (SELECT 1 FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
+           sp."FirstName" || ' ' || sp."LastName", sp."Phone", a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State",
+           a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image"
+    FROM lines l
+    JOIN cs ON cs."ScheduleID" = l."ScheduleID"
+    JOIN "tblSchedule" s ON s."ScheduleID" = l."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = p."ProviderSpecialistID"
+    LEFT JOIN days r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
+    LEFT JOIN days v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
+    LEFT JOIN fees fe ON fe."ScheduleID" = l."ScheduleID" AND fe.n = l.n
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    WHERE l.n = 1 OR r.n IS NOT NULL OR v.n IS NOT NULL OR fe.n IS NOT NULL
+    ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID", l.n
+$$;
+
+-- The provider's notice that care ends: a line per schedule of the certificate, effective on the certificate's date
+-- (else the schedule's stop date).
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "FamilyID" integer,
+               "FamilyFirstName" text, "FamilyLastName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "ProgramName" text, "ContractingTech" text,
+               "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT cs."CertificateID", s."ScheduleID", c."ChildID", c."FirstName", c."LastName", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName",
+           f."SecondaryFirstName", f."SecondaryLastName", p."ProviderID", p."ProviderName", ty."ProviderType", p."Address1", p."Address2", p."City",
+           p."State", p."ZipCode", coalesce(cs."EffectiveDate", s."StopDate"), cs."CreationDate", cs."Notes",
+           (("rptbScheduleProgram"(s."ScheduleID"))."ProgramName"), tech."FirstName" || ' ' || tech."LastName", fs."FirstName" || ' ' || fs."LastName",
+           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image"
+    FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") cs
+    JOIN "tblSchedule" s ON s."ScheduleID" = cs."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpSpecialist" tech ON tech."SpecialistID" = p."ProviderSpecialistID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") fs ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID"
+$$;
+
+-- A certificate's lines, one schedule's lines together (CombinedSchedule) or as they stand (Default); the criteria of the
+-- provider NOA screen narrow them.
+DROP FUNCTION IF EXISTS "srptCertificate_Default"(double precision);
+CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptbCertificateLines"(NULL, "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_CombinedSchedule"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."Weekend", x."StartTime", x."ScheduleDetailID"
+$$;
+
+-- The child care service agreement of a certificate: its schedule lines with the provider, the parent and the fees; a
+-- line on a full-fee rate is a private family's.
+CREATE OR REPLACE FUNCTION "srptChildCareServiceAgreement"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "FamilyID" integer, "ParentName" text, "ParentAddress" text,
+               "ParentCity" text, "ParentState" text, "ParentZipCode" text, "ProviderName" text, "ProviderAddress" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "ProviderPhone" text, "AgencyName" text, "StartDate" timestamp, "StopDate" timestamp,
+               "PrivateFamily" boolean, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean,
+               "Friday" boolean, "Saturday" boolean, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric,
+               "FullTimeFee" numeric, "PartTimeFee" numeric, "FullFeeRate" numeric, "ProgramCode" text, "Breakfast" boolean, "Lunch" boolean,
+               "Snack" boolean, "Dinner" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ScheduleID", x."ChildID", x."FirstName" || ' ' || x."LastName", x."FamilyID", x."ParentName", concat_ws(' ', f."Address1", f."Address2"),
+           f."City", f."State", f."ZipCode", p."ProviderName", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode", p."Phone",
+           x."AgencyName", x."StartDate", x."StopDate", coalesce(d."FullFeeRate", 0) > 0, x."Sunday", x."Monday", x."Tuesday", x."Wednesday",
+           x."Thursday", x."Friday", x."Saturday", x."StartTime", x."StopTime", x."Hours", x."WeeklyHours", x."FullTimeFee", x."PartTimeFee",
+           d."FullFeeRate", x."ProgramCode", x."Breakfast", x."Lunch", x."Snack", x."Dinner"
+    FROM "srptCertificate_Default"("criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+$$;
+
+-- The documents a certificate asks of its provider (tlnkProviderNOARequiredDocument), a line each per schedule.
+CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("ScheduleID" integer, "ProviderRequiredDocument" text, "EffectiveDate" timestamp, "Notes" text, "ChildID" integer, "ChildName" text,
+               "FamilyID" integer, "FamilyName" text, "ProviderID" integer, "ProviderName" text, "ProviderType" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "AgencyName" text,
+               "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT n."ScheduleID", rd."ProviderRequiredDocument", n."EffectiveDate", n."Notes", n."ChildID", n."ChildFirstName" || ' ' || n."ChildLastName",
+           n."FamilyID", n."FamilyFirstName" || ' ' || n."FamilyLastName", n."ProviderID", n."ProviderName", n."ProviderType", n."ProviderAddress1",
+           n."ProviderAddress2", n."ProviderCity", n."ProviderState", n."ProviderZipCode", n."SpecialistName", n."AgencyName", n."AgencyAddress",
+           n."AgencyCity" || ', ' || n."AgencyState", n."AgencyZipCode", n."AgencyPhone", n."Image"
+    FROM "srptProviderNOATerm"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") n
+    JOIN "tlnkProviderNOARequiredDocument" r ON r."CertificateID" = "criCertificateID"
+    JOIN "tlkpProviderRequiredDocument" rd ON rd."ProviderRequiredDocumentID" = r."ProviderRequiredDocumentID"
 $$;

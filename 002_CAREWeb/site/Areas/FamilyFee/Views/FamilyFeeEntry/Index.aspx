@@ -6,5 +6,6 @@
     <p><button type="button" onclick="act('Calculate')">Calculate</button> <button type="button" onclick="show('ShowDetail')">Show</button>
        <button type="button" onclick="act('CheckDuplicate')">Check duplicates</button> <button type="button" onclick="act('Submit')">Submit to queue</button>
        <button type="button" onclick="act('Clear')">Clear</button>
+       <button form="criteria" formmethod="post" formaction="<%= Url.Action("DisplayFamilyFeeDuplicateReport", "FamilyFeeDuplicateReport", New With {.area = "Reports"}) %>">Print duplicates</button>
        <% If ViewData("FFQueueRights") IsNot Nothing AndAlso ViewData("FFQueueRights").CanView Then %><%= Html.ActionLink("Fee queue", "Index", "FamilyFeeQueue")%><% End If %></p>
 </asp:Content>

@@ -55,7 +55,15 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 }
 
             Dim additionalParameterList = New List(Of SqlParameter) From {
-                New SqlParameter("_Amendment", 0)
+                New SqlParameter("_Amendment", 0),
+                New SqlParameter("_ProviderNOAReportFormat", providerNOAFormat),
+                New SqlParameter("_RateExceedsRMR", CareDataRepository.GetSystemOption("RateExceedsRMR")),
+                New SqlParameter("_NonZeroCoPay", CareDataRepository.GetSystemOption("NonZeroCoPay")),
+                New SqlParameter("_CertificateFormat", certificateFormat),
+                New SqlParameter("_CertificateBarcode", CareDataRepository.GetSystemOption("CertificateBarcode")),
+                New SqlParameter("_ReportTitle", CareDataRepository.GetSystemOption("ReportTitle")),
+                New SqlParameter("_CertificateHideScheduleStop", CareDataRepository.GetSystemOption("CertificateHideScheduleStop")),
+                New SqlParameter("_Language", "Spanish")
             }
 
             AdditionalParameters = additionalParameterList.ToArray
