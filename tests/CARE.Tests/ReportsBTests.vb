@@ -121,7 +121,8 @@ Public Class ReportsBTests
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
         Assert.Contains("name=""CertificateType""", Site.GetPage("/Reports/CertificateReport"))
         For Each type In {"2:Kim Kid{T}|Payee {T}|31.5000", "3:Pat Fam{T}|Payee {T}|31.5000", "0:Kim Kid{T}|Provider {T}|Friday|$25.00",
-                          "1:Provider {T}|Kim Kid{T}|Pat Fam{T}", "7:Provider {T}|Pat Fam{T}|Town{T}", "10:License {T}|Kim Kid{T}|Sam Spec{T}"}
+                          "1:Provider {T}|Kim Kid{T}|Pat Fam{T}", "7:Provider {T}|Pat Fam{T}|Town{T}", "10:License {T}|Kim Kid{T}|Sam Spec{T}",
+                          "5:Program {T}|Kim Kid{T}", "6:Payee {T}|$25.00|555-0111", "8:Kim Kid{T}|Care {T} Schedule|40.0000 hours per week", "9:Kim Kid{T}|Pat Fam{T}"}
             AssertPdf(Report("/Reports/CertificateReport/PrintCertificate", "CertificateID=" & certificate & "&CertificateType=" & type.Split(":"c)(0) &
                              "&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1"), type.Split(":"c)(1))
         Next

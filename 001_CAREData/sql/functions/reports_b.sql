@@ -1478,7 +1478,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The columns of a certificate line (rptbCertificateLines and the certificate procedures that return its rows).
-DO $$ BEGIN
+DO $$ DECLARE a record; BEGIN
     IF to_regtype('"rptbCertificateLine"') IS NULL THEN
         CREATE TYPE "rptbCertificateLine" AS ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
             "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
@@ -1494,10 +1494,13 @@ DO $$ BEGIN
             "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
             "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
             "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text, "ChildName" text);
-    ELSIF NOT EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = '"rptbCertificateLine"'::regclass AND attname = 'ChildName') THEN
-        ALTER TYPE "rptbCertificateLine" ADD ATTRIBUTE "ChildName" text;
+            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text, "ChildName" text, "ProgramName" text,
+            "FamilyFeeEffectiveDate" timestamp, "FaxNumber" text);
     END IF;
+    FOR a IN SELECT * FROM (VALUES (1, 'ChildName', 'text'), (2, 'ProgramName', 'text'), (3, 'FamilyFeeEffectiveDate', 'timestamp'), (4, 'FaxNumber', 'text')) v(i, n, t)
+             WHERE NOT EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = '"rptbCertificateLine"'::regclass AND attname = v.n) ORDER BY i LOOP
+        EXECUTE format('ALTER TYPE "rptbCertificateLine" ADD ATTRIBUTE %I %s', a.n, a.t);
+    END LOOP;
 END $$;
 
 -- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
@@ -1526,7 +1529,7 @@ LANGUAGE sql STABLE AS $$
            a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Extension",
            (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = cert AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1),
            'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text,
-           c."FirstName" || ' ' || c."LastName"
+           c."FirstName" || ' ' || c."LastName", p."ProgramName", h."FamilyFeeEffectiveDate", a."FaxNumber"
     FROM "tblSchedule" s
     JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     JOIN "tblChild" c ON c."ChildID" = s."ChildID"
@@ -1761,4 +1764,103 @@ LANGUAGE sql STABLE AS $$
     FROM "srptProviderNOATerm"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") n
     JOIN "tlnkProviderNOARequiredDocument" r ON r."CertificateID" = "criCertificateID"
     JOIN "tlkpProviderRequiredDocument" rd ON rd."ProviderRequiredDocumentID" = r."ProviderRequiredDocumentID"
+$$;
+
+-- The agencies' certificate layouts. Bananas: the certificate's lines with the agency's fax number.
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Bananas"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID")
+$$;
+
+-- DradaBex: a line per schedule of the certificate (its days and rates come from srptCertificate_Schedule).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Dratarex"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine"
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (x."ProviderID", x."ChildID", x."ScheduleID") *
+    FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
+$$;
+
+-- IxroTo: a line per schedule and line number, the regular (payment type 01) and vacation (02) schedule lines side by side,
+-- each with its days, with the schedule's fixed fee of that number.
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_4CsRenroRio"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp, "FamilyID" integer, "ParentName" text,
+               "ParentAddress" text, "HomePhone" text, "WorkPhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text,
+               "ProviderMailingAddress" text, "ProviderPhoneNumber" text, "ProviderType" text, "PayeeName" text, "StartDate" timestamp,
+               "StopDate" timestamp, "EffectiveDate" timestamp, "ProgramCode" text, "Memo" text, "SiblingDiscount" boolean, "FeeAmount" numeric,
+               "FeeDate" timestamp, "RegularScheduleDetailID" integer, "RegularRateType" text, "RegularWeeklyHours" numeric,
+               "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularVariable" boolean, "RegularSunday" boolean,
+               "RegularMonday" boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean,
+               "RegularSaturday" boolean, "VacationScheduleDetailID" integer, "VacationRateType" text, "VacationWeeklyHours" numeric,
+               "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric, "VacationVariable" boolean, "VacationSunday" boolean,
+               "VacationMonday" boolean, "VacationTuesday" boolean, "VacationWednesday" boolean, "VacationThursday" boolean,
+               "VacationFriday" boolean, "VacationSaturday" boolean, "SpecialistName" text, "SpecialistExtension" text, "AgencyName" text,
+               "AgencyAddress" text, "AgencyPhone" text, "Image" bytea, "AgencyRepImage" bytea)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT l.*, coalesce(pt."PaymentTypeCode", '01') = '02' vac,
+                      row_number() OVER (PARTITION BY l."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY l."ScheduleDetailID") n
+               FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") l
+               JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = l."ScheduleDetailID"
+               LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"),
+    fees AS (SELECT f.*, row_number() OVER (PARTITION BY f."ScheduleID" ORDER BY f."FeeDate", f."ScheduleFeeID") n FROM "tblScheduleFee" f),
+    lines AS (SELECT DISTINCT "ScheduleID", n FROM x)
+    SELECT s."ScheduleID", s."ChildID", s."ChildName", s."BirthDate", s."FamilyID", s."ParentName", s."ParentAddress", f."PrimaryHomePhone",
+           f."PrimaryWorkPhone", p."ProviderID", p."ProviderName", concat_ws(' ', p."Address1", p."Address2", p."City", p."State", p."ZipCode"),
+           concat_ws(' ', p."MailAddress1", p."MailAddress2", p."MailCity", p."MailState", p."MailZipCode"), p."Phone", s."ProviderType",
+           s."ProviderPayeeName", s."StartDate", s."StopDate", coalesce((SELECT t."EffectiveDate" FROM "tcertCertificate" t WHERE t."CertificateID" = "criCertificateID"),
+           "criEffectiveDate", s."StartDate"), s."ProgramCode", s."Memo", s."SiblingDiscount", fe."FeeAmount", fe."FeeDate",
+           r."ScheduleDetailID", r."RateType", r."TotalHours", r."FullTimeRate", r."PartTimeRate", r."Variable", r."Sunday", r."Monday", r."Tuesday",
+           r."Wednesday", r."Thursday", r."Friday", r."Saturday", v."ScheduleDetailID", v."RateType", v."TotalHours", v."FullTimeRate", v."PartTimeRate",
+           v."Variable", v."Sunday", v."Monday", v."Tuesday", v."Wednesday", v."Thursday", v."Friday", v."Saturday", s."SpecialistName", sp."Extension",
+           s."AgencyName", concat_ws(' ', s."Address1", s."AgencyCSZ"), s."AgencyPhone", s."Image", NULL::bytea
+    FROM lines l
+    JOIN LATERAL (SELECT * FROM x WHERE x."ScheduleID" = l."ScheduleID" ORDER BY x.vac, x.n LIMIT 1) s ON true
+    JOIN "tblFamily" f ON f."FamilyID" = s."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") fs ON true
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+    LEFT JOIN x r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
+    LEFT JOIN x v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
+    LEFT JOIN fees fe ON fe."ScheduleID" = l."ScheduleID" AND fe.n = l.n
+    ORDER BY p."ProviderID", s."ChildID", l."ScheduleID", l.n
+$$;
+
+
+-- ELRATIA: a line per day of each schedule line of the certificate, with its times in and out, its payment type and
+-- the certificate's texts.
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA_CAREnet"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "BirthDate" timestamp,
+               "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
+               "FamilyAddress1" text, "FamilyAddress2" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderType" text,
+               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderMainCSZ" text, "MailAddress1" text, "MailAddress2" text,
+               "ProviderMailCSZ" text, "ProviderPhone" text, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean,
+               "WeekDay" text, "TimeInOut" text, "Hours" numeric, "Variable" boolean, "VariableHours" numeric, "ContractedHours" numeric,
+               "PaymentType" text, "Memo" text, "CertificateText" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
+               "Address2" text, "AgencyCSZ" text, "Phone" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT nullif("criCertificateID", 0)::int, x."ScheduleID", x."ChildID", x."FirstName", x."LastName", x."BirthDate", x."FamilyID",
+           f."PrimaryFirstName", f."PrimaryLastName", f."SecondaryFirstName", f."SecondaryLastName", f."Address1", f."Address2", p."ProviderID",
+           p."ProviderName", x."ProviderPayeeName", x."ProviderType", p."Address1", p."Address2", concat_ws(' ', p."City", p."State", p."ZipCode"),
+           p."MailAddress1", p."MailAddress2", concat_ws(' ', p."MailCity", p."MailState", p."MailZipCode"), p."Phone", x."StartDate", x."StopDate",
+           x."PayEnrolled", x."PayActual", to_char(date '2023-01-01' + g - 1, 'FMDay'),
+           to_char(x."StartTime", 'FMHH12:MI AM') || ' - ' || to_char(x."StopTime", 'FMHH12:MI AM'), x."Hours", x."Variable",
+           CASE WHEN x."Variable" THEN x."WeeklyHours" END, x."TotalHours", pt."PaymentType", x."Memo",
+           (SELECT string_agg(t."CertificateText", E'\n') FROM "srptCertificate_Text"(false) t), sp."FirstName", sp."LastName", a."Address1", a."Address2",
+           x."AgencyCSZ", x."AgencyPhone", NULL::bytea
+    FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    CROSS JOIN generate_series(1, 7) g
+    WHERE (g IN (1, 7)) = x."Weekend"
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID", g
 $$;
