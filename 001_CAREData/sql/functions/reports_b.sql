@@ -1562,13 +1562,6 @@ LANGUAGE sql STABLE AS $$
              x."ParentLastName", x."FamilyID", x."ProviderID", x."LastName", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 
--- A certificate's own lines (PrintCertificate).
-CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0)
-RETURNS SETOF "rptbCertificateLine"
-LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
-$$;
-
 -- A certificate's schedule lines of a payment type (the rates of each), its co-payments and its fixed fees (the lines
 -- marked fixed fee, on the schedule's start date, paid by the agency).
 CREATE OR REPLACE FUNCTION "srptCertificate_Schedule"("criCertificateID" double precision DEFAULT 0, "criPaymentTypeCode" text DEFAULT NULL)
@@ -1708,9 +1701,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID"
 $$;
 
--- A certificate's lines, one schedule's lines together (CombinedSchedule) or as they stand (Default); the criteria of the
--- provider NOA screen narrow them.
-DROP FUNCTION IF EXISTS "srptCertificate_Default"(double precision);
+-- A certificate's own lines (PrintCertificate), one schedule's lines together (CombinedSchedule) or as they stand
+-- (Default); the criteria of the provider NOA screen narrow them.
 CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
 RETURNS SETOF "rptbCertificateLine"
