@@ -129,6 +129,30 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J125_AgencyLayoutsThatTheOptionsChoose()
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Dim saved = "CertificateID=" & certificate & "&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1&CertificateType="
+        Dim family = "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=1"
+        Dim options = Sql("SELECT string_agg(""OptionName"" || '=' || ""OptionValue"", ',') FROM ""tlkpOption"" WHERE ""OptionName"" IN ('CertificateFormat', 'ProviderNOAFormat')")
+        Try
+            ' CertificateFormat 3 DradaBex, 4 IxroTo, 5 ELRATIA; ProviderNOAFormat 5 MIVORIA (other rates), 7 GARNOBEX (children).
+            For Each run In {"CertificateFormat=3:PrintFamilyCertificate:" & family & ":Program {T}|Kim Kid{T}|Payee {T}",
+                             "CertificateFormat=4:PrintCertificate:" & saved & "4:Kim Kid{T}|P{T}|Provider {T}",
+                             "CertificateFormat=5:PrintFamilyCertificate:" & family & ":Kim Kid{T}|Care {T} Schedule",
+                             "ProviderNOAFormat=5:PrintCertificate:" & saved & "0:Kim Kid{T}|Care {T}|Full Time|50.0000",
+                             "ProviderNOAFormat=7:PrintCertificate:" & saved & "1:Kim Kid{T}|Pat Fam{T}"}
+                Dim r = run.Split(":"c)
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & r(0).Split("="c)(1) & "' WHERE ""OptionName"" = '" & r(0).Split("="c)(0) & "'")
+                AssertPdf(Report("/Reports/CertificateReport/" & r(1), r(2)), r(3))
+            Next
+        Finally
+            For Each o In options.ToString().Split(","c)
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & o.Split("="c)(1) & "' WHERE ""OptionName"" = '" & o.Split("="c)(0) & "'")
+            Next
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J148_J149_FeeScreensPrintTheirReports()
         Dim criteria = "DivisionID=1&FamilyID={Fam}&ChildID=&ProgramID=&SpecialistID=&ProviderID=&StartDate=01/01/2026&StopDate=03/31/2026"
         For Each button In {"FamilyFeeAdjustment:Print summary:&ProgramGroupID=&Variable=0&TransactionDate=03/31/2026:Kid{T}, Kim|Full {T}|Part {T}|95.2500|-54.7500",

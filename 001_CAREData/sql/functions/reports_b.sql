@@ -1616,6 +1616,31 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
 $$;
 
+-- A schedule's lines a day: each line of its regular (payment type 01, or none) or vacation (02) schedule on each of its
+-- days (a weekend line Saturday and Sunday, the others Monday to Friday), numbered within each of the two; no fixed fees.
+CREATE OR REPLACE FUNCTION "rptbScheduleDays"(sch integer)
+RETURNS TABLE (vac boolean, n bigint, wd text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "RateType" text,
+               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "Variable" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(pt."PaymentTypeCode", '01') = '02',
+           row_number() OVER (PARTITION BY coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY g, d."StartTime", d."ScheduleDetailID"),
+           to_char(date '2023-01-01' + g - 1, 'FMDay'), d."StartTime", d."StopTime", d."Hours", rt."RateType", d."FullTimeRate", d."PartTimeRate",
+           d."FullTimeCoPay", d."PartTimeCoPay", d."Variable"
+    FROM "tblScheduleDetail" d
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+    CROSS JOIN generate_series(1, 7) g
+    WHERE d."ScheduleID" = sch AND (g IN (1, 7)) = d."Weekend" AND NOT coalesce(d."FixedFee", false)
+$$;
+
+-- The office of the agency that a notice's footer names by number (tblAgency's AgencyID), with its address on one line.
+CREATE OR REPLACE FUNCTION "rptbAgencyFooter"(n integer)
+RETURNS TABLE ("Location" text, "Phone" text, "FaxNumber" text, "Website" text, addr text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."Location", a."Phone", a."FaxNumber", a."Website", concat_ws(', ', a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode")
+    FROM "tblAgency" a WHERE a."AgencyID" = n
+$$;
+
 -- The provider's notice of action for a certificate's schedules: a line per day of the regular schedule (payment type
 -- 01) beside the same line number of the vacation schedule (02) and of the schedule's fixed fees (tblScheduleFee, with
 -- their total), under the child, family, provider, program and agency.
@@ -1629,18 +1654,15 @@ RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "Famil
                "VacationStopTime" timestamp, "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "VacWeeklyHours" numeric,
                "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text, "FeeTotal" numeric, "NoFixedFees" boolean,
                "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text,
-               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea)
+               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea,
+               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_TelephoneFax" text, "FooterAgency2_Address" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text,
+               "FooterAgency6_Telephone" text, "FooterAgency6_Address" text, "PlacerAgencyName" text, "PlacerAgencyAddress" text,
+               "PlacerAgencyPhone" text, "PlacerLogoFile" text, "PlacerNOANotes" text)
 LANGUAGE sql STABLE AS $$
     WITH cs AS (SELECT * FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID")),
-    days AS (
-        SELECT d."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' vac, to_char(date '2023-01-01' + g - 1, 'FMDay') wd, d."StartTime",
-               d."StopTime", rt."RateType", d."FullTimeRate", d."PartTimeRate",
-               row_number() OVER (PARTITION BY d."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY g, d."StartTime", d."ScheduleDetailID") n
-        FROM "tblScheduleDetail" d
-        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
-        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
-        CROSS JOIN generate_series(1, 7) g
-        WHERE d."ScheduleID" IN (SELECT "ScheduleID" FROM cs) AND (g IN (1, 7)) = d."Weekend" AND NOT coalesce(d."FixedFee", false)),
+    days AS (SELECT cs."ScheduleID", y.* FROM cs CROSS JOIN LATERAL "rptbScheduleDays"(cs."ScheduleID") y),
     fees AS (
         SELECT f."ScheduleID", f."FeeDescription", f."FeeDate", f."FeeAmount", ft."FixedFeeType",
                row_number() OVER (PARTITION BY f."ScheduleID" ORDER BY f."FeeDate", f."ScheduleFeeID") n
@@ -1656,7 +1678,9 @@ LANGUAGE sql STABLE AS $$
            (SELECT sum(x."FeeAmount") FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
            NOT EXISTS (SELECT 1 FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
            sp."FirstName" || ' ' || sp."LastName", sp."Phone", a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State",
-           a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image"
+           a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image", a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone",
+           concat_ws(' / Fax ', a2."Phone", a2."FaxNumber"), a2.addr, a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr,
+           a."AgencyName", concat_ws(', ', a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode"), a."Phone", a."LogoFile", cs."Notes"
     FROM lines l
     JOIN cs ON cs."ScheduleID" = l."ScheduleID"
     JOIN "tblSchedule" s ON s."ScheduleID" = l."ScheduleID"
@@ -1669,6 +1693,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN days v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
     LEFT JOIN fees fe ON fe."ScheduleID" = l."ScheduleID" AND fe.n = l.n
     CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    LEFT JOIN "rptbAgencyFooter"(1) a1 ON true LEFT JOIN "rptbAgencyFooter"(2) a2 ON true
+    LEFT JOIN "rptbAgencyFooter"(5) a5 ON true LEFT JOIN "rptbAgencyFooter"(6) a6 ON true
     WHERE l.n = 1 OR r.n IS NOT NULL OR v.n IS NOT NULL OR fe.n IS NOT NULL
     ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID", l.n
 $$;
@@ -1682,13 +1708,19 @@ RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer,
                "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
                "ProviderZipCode" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "ProgramName" text, "ContractingTech" text,
                "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
-               "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea)
+               "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea, "FooterAgency1_Location" text,
+               "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text,
+               "FooterAgency2_Telephone" text, "FooterAgency2_TelephoneFax" text, "FooterAgency2_Address" text, "FooterAgency5_Location" text,
+               "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text,
+               "FooterAgency6_Address" text)
 LANGUAGE sql STABLE AS $$
     SELECT cs."CertificateID", s."ScheduleID", c."ChildID", c."FirstName", c."LastName", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName",
            f."SecondaryFirstName", f."SecondaryLastName", p."ProviderID", p."ProviderName", ty."ProviderType", p."Address1", p."Address2", p."City",
            p."State", p."ZipCode", coalesce(cs."EffectiveDate", s."StopDate"), cs."CreationDate", cs."Notes",
            (("rptbScheduleProgram"(s."ScheduleID"))."ProgramName"), tech."FirstName" || ' ' || tech."LastName", fs."FirstName" || ' ' || fs."LastName",
-           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image"
+           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image",
+           a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone", concat_ws(' / Fax ', a2."Phone", a2."FaxNumber"), a2.addr,
+           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr
     FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") cs
     JOIN "tblSchedule" s ON s."ScheduleID" = cs."ScheduleID"
     JOIN "tblChild" c ON c."ChildID" = s."ChildID"
@@ -1698,6 +1730,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpSpecialist" tech ON tech."SpecialistID" = p."ProviderSpecialistID"
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") fs ON true
     CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    LEFT JOIN "rptbAgencyFooter"(1) a1 ON true LEFT JOIN "rptbAgencyFooter"(2) a2 ON true
+    LEFT JOIN "rptbAgencyFooter"(5) a5 ON true LEFT JOIN "rptbAgencyFooter"(6) a6 ON true
     ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID"
 $$;
 
@@ -1776,23 +1810,30 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 
+-- The columns of a certificate's regular and vacation lines side by side (the IxroTo layouts).
+DO $$ BEGIN
+    IF to_regtype('"rptbCertificateSideBySide"') IS NULL THEN
+        CREATE TYPE "rptbCertificateSideBySide" AS ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp, "FamilyID" integer, "ParentName" text,
+            "ParentAddress" text, "HomePhone" text, "WorkPhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text,
+            "ProviderMailingAddress" text, "ProviderPhoneNumber" text, "ProviderType" text, "PayeeName" text, "StartDate" timestamp,
+            "StopDate" timestamp, "EffectiveDate" timestamp, "ProgramCode" text, "Memo" text, "SiblingDiscount" boolean, "FeeAmount" numeric,
+            "FeeDate" timestamp, "RegularScheduleDetailID" integer, "RegularRateType" text, "RegularWeeklyHours" numeric,
+            "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularVariable" boolean, "RegularSunday" boolean,
+            "RegularMonday" boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean,
+            "RegularSaturday" boolean, "VacationScheduleDetailID" integer, "VacationRateType" text, "VacationWeeklyHours" numeric,
+            "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric, "VacationVariable" boolean, "VacationSunday" boolean,
+            "VacationMonday" boolean, "VacationTuesday" boolean, "VacationWednesday" boolean, "VacationThursday" boolean,
+            "VacationFriday" boolean, "VacationSaturday" boolean, "SpecialistName" text, "SpecialistExtension" text, "AgencyName" text,
+            "AgencyAddress" text, "AgencyPhone" text, "Image" bytea, "AgencyRepImage" bytea);
+    END IF;
+END $$;
+
 -- IxroTo: a line per schedule and line number, the regular (payment type 01) and vacation (02) schedule lines side by side,
 -- each with its days, with the schedule's fixed fee of that number.
 CREATE OR REPLACE FUNCTION "srptCertificate_Default_4CsRenroRio"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criEffectiveDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp, "FamilyID" integer, "ParentName" text,
-               "ParentAddress" text, "HomePhone" text, "WorkPhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text,
-               "ProviderMailingAddress" text, "ProviderPhoneNumber" text, "ProviderType" text, "PayeeName" text, "StartDate" timestamp,
-               "StopDate" timestamp, "EffectiveDate" timestamp, "ProgramCode" text, "Memo" text, "SiblingDiscount" boolean, "FeeAmount" numeric,
-               "FeeDate" timestamp, "RegularScheduleDetailID" integer, "RegularRateType" text, "RegularWeeklyHours" numeric,
-               "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularVariable" boolean, "RegularSunday" boolean,
-               "RegularMonday" boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean,
-               "RegularSaturday" boolean, "VacationScheduleDetailID" integer, "VacationRateType" text, "VacationWeeklyHours" numeric,
-               "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric, "VacationVariable" boolean, "VacationSunday" boolean,
-               "VacationMonday" boolean, "VacationTuesday" boolean, "VacationWednesday" boolean, "VacationThursday" boolean,
-               "VacationFriday" boolean, "VacationSaturday" boolean, "SpecialistName" text, "SpecialistExtension" text, "AgencyName" text,
-               "AgencyAddress" text, "AgencyPhone" text, "Image" bytea, "AgencyRepImage" bytea)
+RETURNS SETOF "rptbCertificateSideBySide"
 LANGUAGE sql STABLE AS $$
     WITH x AS (SELECT l.*, coalesce(pt."PaymentTypeCode", '01') = '02' vac,
                       row_number() OVER (PARTITION BY l."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY l."ScheduleDetailID") n
@@ -1823,18 +1864,26 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 
--- ELRATIA: a line per day of each schedule line of the certificate, with its times in and out, its payment type and
--- the certificate's texts.
+-- The columns of a certificate's line a day (the ELRATIA layouts).
+DO $$ BEGIN
+    IF to_regtype('"rptbCertificateDay"') IS NULL THEN
+        CREATE TYPE "rptbCertificateDay" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "BirthDate" timestamp,
+            "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
+            "FamilyAddress1" text, "FamilyAddress2" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderType" text,
+            "ProviderAddress1" text, "ProviderAddress2" text, "ProviderMainCSZ" text, "MailAddress1" text, "MailAddress2" text,
+            "ProviderMailCSZ" text, "ProviderPhone" text, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean,
+            "WeekDay" text, "TimeInOut" text, "Hours" numeric, "Variable" boolean, "VariableHours" numeric, "ContractedHours" numeric,
+            "PaymentType" text, "Memo" text, "CertificateText" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
+            "Address2" text, "AgencyCSZ" text, "Phone" text, "Image" bytea);
+    END IF;
+END $$;
+
+-- ELRATIA: a line per day of each schedule line of the certificate (else of the criteria on the effective date), with
+-- its times in and out, its payment type and the certificate's texts; _All for the family certificates.
 CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA_CAREnet"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "BirthDate" timestamp,
-               "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
-               "FamilyAddress1" text, "FamilyAddress2" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderType" text,
-               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderMainCSZ" text, "MailAddress1" text, "MailAddress2" text,
-               "ProviderMailCSZ" text, "ProviderPhone" text, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean,
-               "WeekDay" text, "TimeInOut" text, "Hours" numeric, "Variable" boolean, "VariableHours" numeric, "ContractedHours" numeric,
-               "PaymentType" text, "Memo" text, "CertificateText" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
-               "Address2" text, "AgencyCSZ" text, "Phone" text, "Image" bytea)
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS SETOF "rptbCertificateDay"
 LANGUAGE sql STABLE AS $$
     SELECT nullif("criCertificateID", 0)::int, x."ScheduleID", x."ChildID", x."FirstName", x."LastName", x."BirthDate", x."FamilyID",
            f."PrimaryFirstName", f."PrimaryLastName", f."SecondaryFirstName", f."SecondaryLastName", f."Address1", f."Address2", p."ProviderID",
@@ -1845,7 +1894,7 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN x."Variable" THEN x."WeeklyHours" END, x."TotalHours", pt."PaymentType", x."Memo",
            (SELECT string_agg(t."CertificateText", E'\n') FROM "srptCertificate_Text"(false) t), sp."FirstName", sp."LastName", a."Address1", a."Address2",
            x."AgencyCSZ", x."AgencyPhone", NULL::bytea
-    FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
+    FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
     JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
     JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
@@ -1855,4 +1904,88 @@ LANGUAGE sql STABLE AS $$
     CROSS JOIN generate_series(1, 7) g
     WHERE (g IN (1, 7)) = x."Weekend"
     ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID", g
+$$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA_All"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
+    "criUserID" double precision DEFAULT NULL)
+RETURNS SETOF "rptbCertificateDay"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_ELRATIA_CAREnet"(0, "criDivisionID", "criFamilyID", "criChildID", "criProviderID", "criEffectiveDate")
+$$;
+
+-- The family certificates in the IxroTo layout (a certificate's own, or the criteria on the effective date).
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_4CsRenroRio"("criCertificateID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL,
+    "criChildID" double precision DEFAULT NULL)
+RETURNS SETOF "rptbCertificateSideBySide"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_Default_4CsRenroRio"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID", "criEffectiveDate")
+$$;
+
+-- A provider NOA's other rates: the certificate's schedule lines of payment types other than regular (01) and vacation
+-- (02), a line each for the full-time and the part-time rate.
+CREATE OR REPLACE FUNCTION "srptProviderNOA_subOtherRates"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("PaymentType" text, "RateType" text, "CareTime" text, "Description" text, "Rate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT pt."PaymentType", x."RateType", r.ct, x."ProgramSort", r.rate
+    FROM "srptCertificate_Default"("criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    CROSS JOIN LATERAL (VALUES (1, 'Full Time', x."FullTimeRate"), (2, 'Part Time', x."PartTimeRate")) r(i, ct, rate)
+    WHERE pt."PaymentTypeCode" NOT IN ('01', '02') AND r.rate IS NOT NULL
+    ORDER BY pt."PaymentType", x."ScheduleDetailID", r.i
+$$;
+
+-- The children of a provider's termination NOA (GARNOBEX layout).
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_GARNOBEX_Children"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT n."ChildID", n."ChildFirstName" || ' ' || n."ChildLastName" FROM "srptProviderNOATerm"("criCertificateID") n ORDER BY 2
+$$;
+
+-- The family certificates in the DradaBex layout: the family certificate's schedules (srptCertificate_Family, its criteria
+-- and order), a line per day of the regular schedule (payment type 01) beside the same line number of the vacation
+-- schedule (02), with the schedule's fixed fee.
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
+    "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("GroupID" integer, "FamilyID" integer, "ParentName" text, "ParentFirstName" text, "ParentLastName" text, "ParentFirstNameSort" text,
+               "ParentLastNameSort" text, "ParentAddress" text, "ChildID" integer, "ChildName" text, "FirstName" text, "LastName" text,
+               "BirthDate" timestamp, "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp, "ProgramName" text, "Memo" text,
+               "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PaidByParent" boolean, "PaidByAgency" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
+               "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
+               "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text, "SpecialistFirstNameSort" text,
+               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text, "Image" bytea, "RegularVacationID" bigint,
+               "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp, "RegularHours" numeric, "RegularRateType" text,
+               "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularFullTimeCoPay" numeric, "RegularPartTimeCoPay" numeric,
+               "RegularVariable" boolean, "RegularPayActualEnrolled" text, "VacationWeekDay" text, "VacationStartTime" timestamp,
+               "VacationStopTime" timestamp, "VacationHours" numeric, "VacationRateType" text, "VacationFullTimeRate" numeric,
+               "VacationPartTimeRate" numeric, "VacationFullTimeCoPay" numeric, "VacationPartTimeCoPay" numeric, "VacationVariable" boolean,
+               "VacationPayActualEnrolled" text)
+LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT l.*, row_number() OVER () o FROM "srptCertificate_Family"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID",
+                   "criChildID", "criUserID", "criPrintAddress", "criSortOption", "criReportFormat", "criCalledFrom", "criCertificateID") l),
+    s AS (SELECT DISTINCT ON (x."ScheduleID") *, CASE WHEN x."PayActual" THEN 'Actual' WHEN x."PayEnrolled" THEN 'Enrolled' END pae
+          FROM x ORDER BY x."ScheduleID", x.o),
+    days AS (SELECT s."ScheduleID", s.pae, y.* FROM s CROSS JOIN LATERAL "rptbScheduleDays"(s."ScheduleID") y),
+    lines AS (SELECT DISTINCT "ScheduleID", n FROM days)
+    SELECT s."GroupID", s."FamilyID", s."ParentName", s."ParentFirstName", s."ParentLastName", s."ParentFirstName", s."ParentLastNameSort",
+           s."ParentAddress", s."ChildID", s."ChildName", s."FirstName", s."LastName", s."BirthDate", s."ScheduleID", s."StartDate", s."StopDate",
+           s."ProgramName", s."Memo", s."SiblingDiscount", s."AboveRMR", s."NonZeroCoPay", s."PaidByParent", NOT coalesce(s."PaidByParent", false),
+           fe."FeeAmount", fe."FeeDate", s."FullTimeFee", s."PartTimeFee", s."FamilyFeeType", s."FamilyFeeEffectiveDate", s."FeeRateTypeSpanish",
+           s."ProviderID", s."ProviderPayeeName", s."ProviderPayeeLabel", s."ProviderType", s."ProviderTypeID", s."ProviderAddress1", s."ProviderAddress2",
+           s."ProviderCity", s."ProviderState", s."ProviderZipCode", s."SpecialistName", s."SpecialistLastNameSort", s."SpecialistFirstNameSort",
+           s."AgencyName", s."Address1", s."AgencyCSZ", s."AgencyPhone", s."Extension", s."Image", l.n, r.wd, r."StartTime", r."StopTime", r."Hours",
+           r."RateType", r."FullTimeRate", r."PartTimeRate", r."FullTimeCoPay", r."PartTimeCoPay", r."Variable", r.pae, v.wd, v."StartTime",
+           v."StopTime", v."Hours", v."RateType", v."FullTimeRate", v."PartTimeRate", v."FullTimeCoPay", v."PartTimeCoPay", v."Variable", v.pae
+    FROM lines l
+    JOIN s ON s."ScheduleID" = l."ScheduleID"
+    LEFT JOIN days r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
+    LEFT JOIN days v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
+    LEFT JOIN LATERAL (SELECT f."FeeAmount", f."FeeDate" FROM "tblScheduleFee" f WHERE f."ScheduleID" = l."ScheduleID" ORDER BY f."FeeDate" LIMIT 1) fe ON true
+    ORDER BY s.o, l.n
 $$;

@@ -63,7 +63,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 New SqlParameter("_CertificateBarcode", CareDataRepository.GetSystemOption("CertificateBarcode")),
                 New SqlParameter("_ReportTitle", CareDataRepository.GetSystemOption("ReportTitle")),
                 New SqlParameter("_CertificateHideScheduleStop", CareDataRepository.GetSystemOption("CertificateHideScheduleStop")),
-                New SqlParameter("_Language", "Spanish")
+                New SqlParameter("_Language", "Spanish"),
+                New SqlParameter("_CertificateID", form("CertificateID"))
             }
 
             AdditionalParameters = additionalParameterList.ToArray
