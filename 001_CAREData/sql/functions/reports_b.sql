@@ -1616,87 +1616,12 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
 $$;
 
--- A schedule's lines a day: each line of its regular (payment type 01, or none) or vacation (02) schedule on each of its
--- days (a weekend line Saturday and Sunday, the others Monday to Friday), numbered within each of the two; no fixed fees.
-CREATE OR REPLACE FUNCTION "rptbScheduleDays"(sch integer)
-RETURNS TABLE (vac boolean, n bigint, wd text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "RateType" text,
-               "FullTimeRate" numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "Variable" boolean)
-LANGUAGE sql STABLE AS $$
-    SELECT coalesce(pt."PaymentTypeCode", '01') = '02',
-           row_number() OVER (PARTITION BY coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY g, d."StartTime", d."ScheduleDetailID"),
-           to_char(date '2023-01-01' + g - 1, 'FMDay'), d."StartTime", d."StopTime", d."Hours", rt."RateType", d."FullTimeRate", d."PartTimeRate",
-           d."FullTimeCoPay", d."PartTimeCoPay", d."Variable"
-    FROM "tblScheduleDetail" d
-    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
-    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
-    CROSS JOIN generate_series(1, 7) g
-    WHERE d."ScheduleID" = sch AND (g IN (1, 7)) = d."Weekend" AND NOT coalesce(d."FixedFee", false)
-$$;
-
 -- The office of the agency that a notice's footer names by number (tblAgency's AgencyID), with its address on one line.
 CREATE OR REPLACE FUNCTION "rptbAgencyFooter"(n integer)
 RETURNS TABLE ("Location" text, "Phone" text, "FaxNumber" text, "Website" text, addr text)
 LANGUAGE sql STABLE AS $$
     SELECT a."Location", a."Phone", a."FaxNumber", a."Website", concat_ws(', ', a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode")
     FROM "tblAgency" a WHERE a."AgencyID" = n
-$$;
-
--- The provider's notice of action for a certificate's schedules: a line per day of the regular schedule (payment type
--- 01) beside the same line number of the vacation schedule (02) and of the schedule's fixed fees (tblScheduleFee, with
--- their total), under the child, family, provider, program and agency.
-CREATE OR REPLACE FUNCTION "srptProviderNOA"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "FamilyID" integer, "FamilyName" text, "SecondaryFamilyName" text,
-               "ProviderID" integer, "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
-               "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text,
-               "ProgramName" text, "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp, "RegRateType" text,
-               "RegFullTimeRate" numeric, "RegPartTimeRate" numeric, "RegWeeklyHours" numeric, "VacationWeekDay" text, "VacationStartTime" timestamp,
-               "VacationStopTime" timestamp, "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "VacWeeklyHours" numeric,
-               "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text, "FeeTotal" numeric, "NoFixedFees" boolean,
-               "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text,
-               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea,
-               "FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
-               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_TelephoneFax" text, "FooterAgency2_Address" text,
-               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text,
-               "FooterAgency6_Telephone" text, "FooterAgency6_Address" text, "PlacerAgencyName" text, "PlacerAgencyAddress" text,
-               "PlacerAgencyPhone" text, "PlacerLogoFile" text, "PlacerNOANotes" text)
-LANGUAGE sql STABLE AS $$
-    WITH cs AS (SELECT * FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID")),
-    days AS (SELECT cs."ScheduleID", y.* FROM cs CROSS JOIN LATERAL "rptbScheduleDays"(cs."ScheduleID") y),
-    fees AS (
-        SELECT f."ScheduleID", f."FeeDescription", f."FeeDate", f."FeeAmount", ft."FixedFeeType",
-               row_number() OVER (PARTITION BY f."ScheduleID" ORDER BY f."FeeDate", f."ScheduleFeeID") n
-        FROM "tblScheduleFee" f LEFT JOIN "tlkpFixedFeeType" ft ON ft."FixedFeeTypeID" = f."FixedFeeTypeID"
-        WHERE f."ScheduleID" IN (SELECT "ScheduleID" FROM cs)),
-    lines AS (SELECT "ScheduleID", n FROM days UNION SELECT "ScheduleID", n FROM fees UNION SELECT "ScheduleID", 1 FROM cs)
-    SELECT s."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
-           nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''), p."ProviderID", p."ProviderName", ty."ProviderType",
-           p."Address1", p."Address2", p."City", p."State", p."ZipCode", s."StartDate", coalesce(cs."EffectiveDate", s."StartDate"), cs."CreationDate",
-           cs."Notes", (("rptbScheduleProgram"(s."ScheduleID"))."ProgramName"), r.wd, r."StartTime", r."StopTime", r."RateType", r."FullTimeRate",
-           r."PartTimeRate", s."WeeklyHoursRegular", v.wd, v."StartTime", v."StopTime", v."RateType", v."FullTimeRate", v."PartTimeRate",
-           s."WeeklyHoursVacation", fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType",
-           (SELECT sum(x."FeeAmount") FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
-           NOT EXISTS (SELECT 1 FROM "tblScheduleFee" x WHERE x."ScheduleID" = s."ScheduleID"),
-           sp."FirstName" || ' ' || sp."LastName", sp."Phone", a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State",
-           a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image", a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone",
-           concat_ws(' / Fax ', a2."Phone", a2."FaxNumber"), a2.addr, a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr,
-           a."AgencyName", concat_ws(', ', a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode"), a."Phone", a."LogoFile", cs."Notes"
-    FROM lines l
-    JOIN cs ON cs."ScheduleID" = l."ScheduleID"
-    JOIN "tblSchedule" s ON s."ScheduleID" = l."ScheduleID"
-    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
-    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
-    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
-    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
-    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = p."ProviderSpecialistID"
-    LEFT JOIN days r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
-    LEFT JOIN days v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
-    LEFT JOIN fees fe ON fe."ScheduleID" = l."ScheduleID" AND fe.n = l.n
-    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
-    LEFT JOIN "rptbAgencyFooter"(1) a1 ON true LEFT JOIN "rptbAgencyFooter"(2) a2 ON true
-    LEFT JOIN "rptbAgencyFooter"(5) a5 ON true LEFT JOIN "rptbAgencyFooter"(6) a6 ON true
-    WHERE l.n = 1 OR r.n IS NOT NULL OR v.n IS NOT NULL OR fe.n IS NOT NULL
-    ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID", l.n
 $$;
 
 -- The provider's notice that care ends: a line per schedule of the certificate, effective on the certificate's date
@@ -1735,78 +1660,12 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID"
 $$;
 
--- A certificate's own lines (PrintCertificate), one schedule's lines together (CombinedSchedule) or as they stand
--- (Default); the criteria of the provider NOA screen narrow them.
+-- A certificate's own lines (PrintCertificate); the criteria of the provider NOA screen narrow them.
 CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
 RETURNS SETOF "rptbCertificateLine"
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "rptbCertificateLines"(NULL, "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
-    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
-$$;
-
-CREATE OR REPLACE FUNCTION "srptCertificate_CombinedSchedule"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS SETOF "rptbCertificateLine"
-LANGUAGE sql STABLE AS $$
-    SELECT * FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
-    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."Weekend", x."StartTime", x."ScheduleDetailID"
-$$;
-
--- The child care service agreement of a certificate: its schedule lines with the provider, the parent and the fees; a
--- line on a full-fee rate is a private family's.
-CREATE OR REPLACE FUNCTION "srptChildCareServiceAgreement"("criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "FamilyID" integer, "ParentName" text, "ParentAddress" text,
-               "ParentCity" text, "ParentState" text, "ParentZipCode" text, "ProviderName" text, "ProviderAddress" text, "ProviderCity" text,
-               "ProviderState" text, "ProviderZipCode" text, "ProviderPhone" text, "AgencyName" text, "StartDate" timestamp, "StopDate" timestamp,
-               "PrivateFamily" boolean, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean,
-               "Friday" boolean, "Saturday" boolean, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric,
-               "FullTimeFee" numeric, "PartTimeFee" numeric, "FullFeeRate" numeric, "ProgramCode" text, "Breakfast" boolean, "Lunch" boolean,
-               "Snack" boolean, "Dinner" boolean)
-LANGUAGE sql STABLE AS $$
-    SELECT x."ScheduleID", x."ChildID", x."FirstName" || ' ' || x."LastName", x."FamilyID", x."ParentName", concat_ws(' ', f."Address1", f."Address2"),
-           f."City", f."State", f."ZipCode", p."ProviderName", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode", p."Phone",
-           x."AgencyName", x."StartDate", x."StopDate", coalesce(d."FullFeeRate", 0) > 0, x."Sunday", x."Monday", x."Tuesday", x."Wednesday",
-           x."Thursday", x."Friday", x."Saturday", x."StartTime", x."StopTime", x."Hours", x."WeeklyHours", x."FullTimeFee", x."PartTimeFee",
-           d."FullFeeRate", x."ProgramCode", x."Breakfast", x."Lunch", x."Snack", x."Dinner"
-    FROM "srptCertificate_Default"("criCertificateID") x
-    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
-    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
-    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
-$$;
-
--- The documents a certificate asks of its provider (tlnkProviderNOARequiredDocument), a line each per schedule.
-CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS TABLE ("ScheduleID" integer, "ProviderRequiredDocument" text, "EffectiveDate" timestamp, "Notes" text, "ChildID" integer, "ChildName" text,
-               "FamilyID" integer, "FamilyName" text, "ProviderID" integer, "ProviderName" text, "ProviderType" text, "ProviderAddress1" text,
-               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "AgencyName" text,
-               "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "Image" bytea)
-LANGUAGE sql STABLE AS $$
-    SELECT n."ScheduleID", rd."ProviderRequiredDocument", n."EffectiveDate", n."Notes", n."ChildID", n."ChildFirstName" || ' ' || n."ChildLastName",
-           n."FamilyID", n."FamilyFirstName" || ' ' || n."FamilyLastName", n."ProviderID", n."ProviderName", n."ProviderType", n."ProviderAddress1",
-           n."ProviderAddress2", n."ProviderCity", n."ProviderState", n."ProviderZipCode", n."SpecialistName", n."AgencyName", n."AgencyAddress",
-           n."AgencyCity" || ', ' || n."AgencyState", n."AgencyZipCode", n."AgencyPhone", n."Image"
-    FROM "srptProviderNOATerm"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") n
-    JOIN "tlnkProviderNOARequiredDocument" r ON r."CertificateID" = "criCertificateID"
-    JOIN "tlkpProviderRequiredDocument" rd ON rd."ProviderRequiredDocumentID" = r."ProviderRequiredDocumentID"
-$$;
-
--- The agencies' certificate layouts. Bananas: the certificate's lines with the agency's fax number.
-CREATE OR REPLACE FUNCTION "srptCertificate_Default_Bananas"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS SETOF "rptbCertificateLine"
-LANGUAGE sql STABLE AS $$
-    SELECT * FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID")
-$$;
-
--- DradaBex: a line per schedule of the certificate (its days and rates come from srptCertificate_Schedule).
-CREATE OR REPLACE FUNCTION "srptCertificate_Default_Dratarex"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
-RETURNS SETOF "rptbCertificateLine"
-LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT ON (x."ProviderID", x."ChildID", x."ScheduleID") *
-    FROM "srptCertificate_Default"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") x
     ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 
@@ -1923,69 +1782,3 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptCertificate_Default_4CsRenroRio"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID", "criEffectiveDate")
 $$;
 
--- A provider NOA's other rates: the certificate's schedule lines of payment types other than regular (01) and vacation
--- (02), a line each for the full-time and the part-time rate.
-CREATE OR REPLACE FUNCTION "srptProviderNOA_subOtherRates"("criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("PaymentType" text, "RateType" text, "CareTime" text, "Description" text, "Rate" numeric)
-LANGUAGE sql STABLE AS $$
-    SELECT pt."PaymentType", x."RateType", r.ct, x."ProgramSort", r.rate
-    FROM "srptCertificate_Default"("criCertificateID") x
-    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
-    JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
-    CROSS JOIN LATERAL (VALUES (1, 'Full Time', x."FullTimeRate"), (2, 'Part Time', x."PartTimeRate")) r(i, ct, rate)
-    WHERE pt."PaymentTypeCode" NOT IN ('01', '02') AND r.rate IS NOT NULL
-    ORDER BY pt."PaymentType", x."ScheduleDetailID", r.i
-$$;
-
--- The children of a provider's termination NOA (GARNOBEX layout).
-CREATE OR REPLACE FUNCTION "srptProviderNOATerm_GARNOBEX_Children"("criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("ChildID" integer, "ChildName" text)
-LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT n."ChildID", n."ChildFirstName" || ' ' || n."ChildLastName" FROM "srptProviderNOATerm"("criCertificateID") n ORDER BY 2
-$$;
-
--- The family certificates in the DradaBex layout: the family certificate's schedules (srptCertificate_Family, its criteria
--- and order), a line per day of the regular schedule (payment type 01) beside the same line number of the vacation
--- schedule (02), with the schedule's fixed fee.
-CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
-    "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
-    "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
-    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("GroupID" integer, "FamilyID" integer, "ParentName" text, "ParentFirstName" text, "ParentLastName" text, "ParentFirstNameSort" text,
-               "ParentLastNameSort" text, "ParentAddress" text, "ChildID" integer, "ChildName" text, "FirstName" text, "LastName" text,
-               "BirthDate" timestamp, "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp, "ProgramName" text, "Memo" text,
-               "SiblingDiscount" boolean, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PaidByParent" boolean, "PaidByAgency" boolean,
-               "FeeAmount" numeric, "FeeDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeType" smallint,
-               "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "ProviderID" integer, "ProviderPayeeName" text, "ProviderPayeeLabel" text,
-               "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
-               "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text, "SpecialistFirstNameSort" text,
-               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text, "Image" bytea, "RegularVacationID" bigint,
-               "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp, "RegularHours" numeric, "RegularRateType" text,
-               "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularFullTimeCoPay" numeric, "RegularPartTimeCoPay" numeric,
-               "RegularVariable" boolean, "RegularPayActualEnrolled" text, "VacationWeekDay" text, "VacationStartTime" timestamp,
-               "VacationStopTime" timestamp, "VacationHours" numeric, "VacationRateType" text, "VacationFullTimeRate" numeric,
-               "VacationPartTimeRate" numeric, "VacationFullTimeCoPay" numeric, "VacationPartTimeCoPay" numeric, "VacationVariable" boolean,
-               "VacationPayActualEnrolled" text)
-LANGUAGE sql STABLE AS $$
-    WITH x AS (SELECT l.*, row_number() OVER () o FROM "srptCertificate_Family"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID",
-                   "criChildID", "criUserID", "criPrintAddress", "criSortOption", "criReportFormat", "criCalledFrom", "criCertificateID") l),
-    s AS (SELECT DISTINCT ON (x."ScheduleID") *, CASE WHEN x."PayActual" THEN 'Actual' WHEN x."PayEnrolled" THEN 'Enrolled' END pae
-          FROM x ORDER BY x."ScheduleID", x.o),
-    days AS (SELECT s."ScheduleID", s.pae, y.* FROM s CROSS JOIN LATERAL "rptbScheduleDays"(s."ScheduleID") y),
-    lines AS (SELECT DISTINCT "ScheduleID", n FROM days)
-    SELECT s."GroupID", s."FamilyID", s."ParentName", s."ParentFirstName", s."ParentLastName", s."ParentFirstName", s."ParentLastNameSort",
-           s."ParentAddress", s."ChildID", s."ChildName", s."FirstName", s."LastName", s."BirthDate", s."ScheduleID", s."StartDate", s."StopDate",
-           s."ProgramName", s."Memo", s."SiblingDiscount", s."AboveRMR", s."NonZeroCoPay", s."PaidByParent", NOT coalesce(s."PaidByParent", false),
-           fe."FeeAmount", fe."FeeDate", s."FullTimeFee", s."PartTimeFee", s."FamilyFeeType", s."FamilyFeeEffectiveDate", s."FeeRateTypeSpanish",
-           s."ProviderID", s."ProviderPayeeName", s."ProviderPayeeLabel", s."ProviderType", s."ProviderTypeID", s."ProviderAddress1", s."ProviderAddress2",
-           s."ProviderCity", s."ProviderState", s."ProviderZipCode", s."SpecialistName", s."SpecialistLastNameSort", s."SpecialistFirstNameSort",
-           s."AgencyName", s."Address1", s."AgencyCSZ", s."AgencyPhone", s."Extension", s."Image", l.n, r.wd, r."StartTime", r."StopTime", r."Hours",
-           r."RateType", r."FullTimeRate", r."PartTimeRate", r."FullTimeCoPay", r."PartTimeCoPay", r."Variable", r.pae, v.wd, v."StartTime",
-           v."StopTime", v."Hours", v."RateType", v."FullTimeRate", v."PartTimeRate", v."FullTimeCoPay", v."PartTimeCoPay", v."Variable", v.pae
-    FROM lines l
-    JOIN s ON s."ScheduleID" = l."ScheduleID"
-    LEFT JOIN days r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
-    LEFT JOIN days v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
-    LEFT JOIN LATERAL (SELECT f."FeeAmount", f."FeeDate" FROM "tblScheduleFee" f WHERE f."ScheduleID" = l."ScheduleID" ORDER BY f."FeeDate" LIMIT 1) fe ON true
-    ORDER BY s.o, l.n
-$$;
