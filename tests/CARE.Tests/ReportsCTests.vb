@@ -64,8 +64,8 @@ Public Class ReportsCTests
 
     <Fact>
     Public Sub J178_GroupRightsAndUsers()
-        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
-        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
                   "User" & T & ", Una", "u" & T, "Inactive")
         Assert.DoesNotContain("u" & T, Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
     End Sub
@@ -99,7 +99,7 @@ Public Class ReportsCTests
     End Sub
     <Fact>
     Public Sub J161_NOATemplateListing()
-        AssertPdf(Post("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
+        AssertPdf(Report("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
     End Sub
 
     <Fact>
@@ -232,10 +232,12 @@ Public Class ReportsCTests
     End Sub
     <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
-        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
                   "ZipCode", "95000", "PhoneNumber", "5305551212")
         Assert.Contains("value=""Center " & T & """", Site.GetPage("/Reports/FoodProgramApplicationReport/ModifyHeader/" & division))
+        AssertPdf(Report("/Reports/FoodProgramApplicationReport/DisplayReport", "EffectiveDate", "03/01/2026", "DivisionID", division, "FamilyID", Fam.ToString()),
+                  "Center " & T, "5 Elm Town 95000", "Kid" & T, "Kim")
         ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))

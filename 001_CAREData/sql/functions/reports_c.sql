@@ -1109,7 +1109,8 @@ $$;
 -- and classroom asked for), one row a child (DetailType 1: name, foster) and one a parent (DetailType 2: name and the
 -- monthly income of the family's latest income record by then, by source: wages, child support, social security,
 -- other), with the household size and income and the food program band they fall in (tlkpFoodProgramEligibility:
--- Free, Reduced, else Ineligible). ExcludeNoIncomeFamilies leaves out families with no income.
+-- Free, Reduced, else Ineligible). ExcludeNoIncomeFamilies leaves out families with no income. The header (HDR_) is the
+-- family division's saved application header.
 CREATE OR REPLACE FUNCTION "srptFoodProgramApplication"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
     "criChildID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
     "criExcludeNoIncomeFamilies" boolean DEFAULT false)
@@ -1118,7 +1119,8 @@ RETURNS TABLE ("FamilyID" integer, "ReportYear" integer, "Spanish" boolean, "Pri
                "TotalHouseHoldIncome" numeric, "WaiveFoodProgramEligibility" integer, "FoodProgramFree" integer, "FoodProgramReduced" integer,
                "FoodProgramIneligible" integer, "HasFosterChild" integer, "AllFosterChild" integer, "DetailType" integer, "ChildID" integer,
                "MemberFirstName" text, "MemberLastName" text, "MemberMiddleInitial" text, "MemberName" text, "FosterChild" integer, "FosterChildNo" integer,
-               "WorkerIncome" numeric, "ChildSupportIncome" numeric, "SSIncome" numeric, "OtherIncome" numeric)
+               "WorkerIncome" numeric, "ChildSupportIncome" numeric, "SSIncome" numeric, "OtherIncome" numeric,
+               "HDR_CenterName" text, "HDR_Address" text, "HDR_City" text, "HDR_ZipCode" text, "HDR_PhoneNumber" text)
 LANGUAGE sql STABLE AS $$
     WITH kids AS (
         SELECT DISTINCT c.* FROM "tblChild" c
@@ -1166,8 +1168,9 @@ LANGUAGE sql STABLE AS $$
            (f.band = 'F')::int, (f.band = 'R')::int, (coalesce(f.band, '') NOT IN ('F', 'R'))::int, coalesce(f.anyfoster, false)::int,
            coalesce(f.allfoster, false)::int,
            m.dt, m."ChildID", m.fn, m.ln, m.mi, trim(m.fn || ' ' || coalesce(m.mi || '. ', '') || m.ln),
-           m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o
+           m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o, hd."CenterName", hd."Address", hd."City", hd."ZipCode", hd."PhoneNumber"
     FROM fam f JOIN members m ON m."FamilyID" = f."FamilyID"
+    LEFT JOIN "tblFoodProgramApplicationReport_Header" hd ON hd."DivisionID" = f."DivisionID"
     ORDER BY f."PrimaryLastName", f."FamilyID", m.dt, m.ln, m.fn
 $$;
 

@@ -9,6 +9,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             MyBase.OnActionExecuting(filterContext)
             _CAREDataRepository = New CAREData.CAREDataRepository(_CAREContext, HttpContext.User.Identity.Name)
             ObjectName = "FamilyIntakeForm"
+            SetSecurityInformation()
 
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDate("IntakeDate", "A valid Intake date is required."))
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDate("AuthorizationDueDate", "A valid Authorization Due Date is required."))

@@ -8,11 +8,11 @@ Public Class FamilyNOATemplateReportController
 
 
     ''' <summary>
-    ''' Adds nothing to the base class. This page registers no validation rules and sets no object
-    ''' name.
+    ''' This page registers no validation rules; its rights are those of the NOA template setup screen.
     ''' </summary>
     Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
         MyBase.OnActionExecuting(filterContext)
+        SetSecurityInformation("SetupFamilyNOATemplateForm")
     End Sub
 
     Function Index() As ActionResult

@@ -14,6 +14,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
     Public Class GroupRightsReportController
         Inherits ReportController
 
+        Protected Overrides Sub OnActionExecuting(filterContext As ActionExecutingContext)
+            MyBase.OnActionExecuting(filterContext)
+            SetSecurityInformation("SecurityForm")
+        End Sub
+
         Function Index() As ActionResult
             Try
                 CAREDataRepository.CheckSecurityRights()
