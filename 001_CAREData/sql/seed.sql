@@ -515,3 +515,22 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
         ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- reports-c: the family notice of action's layout options, read without a default (ZENROVEX 4: the default staff
+-- layout; the others their standard ones; fee projections off), and the NOA screen's "print first page only" default
+-- (frmFamilyNOAEdit.PrintFirstPageOnly's DefaultValue, off) that the NOA report reads.
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT v.n, v.v FROM (VALUES ('FamilyNOAFormatZENROVEX', '4'), ('FamilyNOAFormatZALDEMEX', '0'), ('FamilyNOAFormatDALLAFEN', '0'),
+        ('RequestForDocumentationFormat', '0'), ('EnableNOAFamilyFeeProjection', '0'), ('EnableCDSSNOAFamilyFeeProjection', '0'),
+        ('FamilyNOADefaultNOAType', '1')) v(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+INSERT INTO "tlkpProperty" ("PropertyType", "PropertyName", "PropertyAlias")
+    SELECT 1, 'DefaultValue', 'DefaultValue' WHERE NOT EXISTS (SELECT 1 FROM "tlkpProperty" WHERE "PropertyName" = 'DefaultValue');
+INSERT INTO "tlkpObject" ("ObjectTypeID", "ObjectName", "ObjectAlias", "CARENETObjectName")
+    SELECT 1, 'frmFamilyNOAEdit', 'Family NOA', 'frmFamilyNOAEdit' WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" WHERE "ObjectName" = 'frmFamilyNOAEdit');
+INSERT INTO "tlkpObjectControl" ("ObjectID", "ControlName", "ControlAlias", "CARENETControlName")
+    SELECT o."ObjectID", 'PrintFirstPageOnly', 'Print first page only', 'PrintFirstPageOnly' FROM "tlkpObject" o WHERE o."ObjectName" = 'frmFamilyNOAEdit'
+      AND NOT EXISTS (SELECT 1 FROM "tlkpObjectControl" c WHERE c."ObjectID" = o."ObjectID" AND c."CARENETControlName" = 'PrintFirstPageOnly');
+INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value", "SysLock")
+    SELECT c."ObjectControlID", p."PropertyID", 'False', false FROM "tlkpObjectControl" c JOIN "tlkpObject" o ON o."ObjectID" = c."ObjectID", "tlkpProperty" p
+    WHERE o."ObjectName" = 'frmFamilyNOAEdit' AND c."CARENETControlName" = 'PrintFirstPageOnly' AND p."PropertyName" = 'DefaultValue'
+      AND NOT EXISTS (SELECT 1 FROM "tlnkObjectControlProperty" x WHERE x."ObjectControlID" = c."ObjectControlID" AND x."PropertyID" = p."PropertyID");

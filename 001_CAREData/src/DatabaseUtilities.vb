@@ -455,7 +455,7 @@ Public Class DatabaseUtilities
         Query.Connection = _SQLCon
 
         ' The procedure is a PostgreSQL function, called with each parameter by its name without
-        ' the "@". A parameter with no value is left out, so the function's default applies.
+        ' the "@". A parameter with no value is left out, so the function's default applies. A name written with a trailing space is trimmed, as SQL Server ignores it.
         ' Output parameters are read back from the result columns of the same names.
         For Each pm In procParameters
             If pm.Value Is Nothing AndAlso pm.Direction = ParameterDirection.Input Then Continue For
@@ -467,7 +467,7 @@ Public Class DatabaseUtilities
             storeParm.Direction = pm.Direction
             If pm.Direction <> ParameterDirection.Output Then Arguments.Add("""" & storeParm.ParameterName & """ => @" & storeParm.ParameterName)
         Next
-        Query.CommandText = "SELECT * FROM """ & procName & """(" & String.Join(", ", Arguments) & ")"
+        Query.CommandText = "SELECT * FROM """ & procName.Trim() & """(" & String.Join(", ", Arguments) & ")"
 
         If retVal Then
             ' make room for the retVal if it's going to be returned

@@ -4,7 +4,7 @@
 -- child scheduled all of 2026 at an hourly rate type with a full-time rate, a monthly fixed payment, attendance on February 2nd and March 2nd and 3rd and an excused
 -- absence on March 4th, and a provider
 -- payment for February (voucher 500000 + its ledger ID, exported in March, transferred in April) against a 150 fee that
--- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, an intake type, food program bands for a household of 13 (free under 4000,
+-- was billed twice, a March fee of 75.50, two receipts (61 in March, 62 in April), a payment plan for both invoices, an NOA template, two notices of action (an approval naming the schedule, and a letter) from a specialist, an intake type, food program bands for a household of 13 (free under 4000,
 -- reduced to 4999.99, base above), the family's
 -- income (a household of 13, of its own size so that other tests' rows don't apply, 4321 of wages
 -- from January 5th) and the fee schedule's row for it (12.34 full time, 6.17 part time).
@@ -115,4 +115,17 @@ BEGIN
         "ReqRcpt", "ReqChange", "Checklist")
     VALUES ((SELECT coalesce(max("NOATemplateID"), 0) + 1 FROM "tlkpNOATemplate"), 0, 0, 'Type __T__', 'Text __T__', true,
         false, false, false, false, false, false, false, false, false, false, false, false, false);
+    INSERT INTO "tlkpSpecialist" ("SpecialistID", "FirstName", "LastName", "Title", "Phone", "Active")
+    VALUES ((SELECT coalesce(max("SpecialistID"), 0) + 1 FROM "tlkpSpecialist"), 'Sam', 'Spec__T__', 'Worker __T__', '5305550000', true);
+    INSERT INTO "tlnkFamilyNOA" ("FamilyNOAID", "FamilyID", "Spanish", "NOADate", "EffectiveDate", "AppealDate", "NOAText", "OtherText", "ReportFormat",
+        "PrintAddress", "InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange", "DelinquentFee",
+        "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "TypeOfChangeHours", "TypeOfChangeRate", "TypeOfChangeLeaveOfAbsence",
+        "TypeOfChangeOther", "Given", "CertifiedMail", "Mailed", "OtherDistribution", "OtherChildCareReceipts", "ExcludePrivateScheduleHours",
+        "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms", "OtherJustification", "Printed", "SpecialistID", "TrackingNumber")
+    SELECT (SELECT coalesce(max("FamilyNOAID"), 0) FROM "tlnkFamilyNOA") + i, fam, false, '2026-02-20', '2026-03-01', '2026-03-20',
+        'Approved __T__', 'Letter __T__', (ARRAY[1, 6])[i], 1, true, false, false, false, false, false, false, false, false, false, false, false, false,
+        false, false, false, false, false, false, true, false, false, false, false, false, false, false, false, false, false,
+        (SELECT max("SpecialistID") FROM "tlkpSpecialist"), 'NOA__T__'
+    FROM generate_series(1, 2) i;
+    INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID") SELECT max("FamilyNOAID") - 1, sch FROM "tlnkFamilyNOA";
 END $$;

@@ -248,4 +248,13 @@ Public Class ReportsCTests
         AssertPdf(Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3",
                        "FamilyTerminationStatus", "1"), "Pat Fam" & T, "From 3/1/2026 To 3/31/2026", "Fee March " & T, "150.0000", "225.5000", "375.5000")
     End Sub
+    <Fact>
+    Public Sub J160_FamilyNoticesOfAction()
+        Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        ' The approval in the default staff layout: the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
+        AssertPdf(Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()), "[X] Services Approved to Begin:", "Pat Fam" & T,
+                  "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
+        ' The letter (type 6) from its specialist.
+        AssertPdf(Post("/Reports/FamilyNOAReport/DisplayReport", "ID", (noa + 1).ToString()), "Dear Pat Fam" & T & ":", "Letter " & T, "Sam Spec" & T)
+    End Sub
 End Class

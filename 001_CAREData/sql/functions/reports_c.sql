@@ -1200,3 +1200,127 @@ LANGUAGE sql STABLE AS $$
     ) x
     ORDER BY x."ProviderName", x."ClassName", x."BusinessWeekStart", CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
 $$;
+
+-- Family notices of action (J160). A notice (tlnkFamilyNOA) with its family's name and addresses (the mailing address
+-- where one is kept), the agency's (the first) appeal and hearing addresses, the notice's specialist, the family's
+-- eligibilities and need statuses in force on the effective date (flags by their names), the fee of the family's
+-- income record then (full/part time, by the fee schedule in force for its size and income) and its signature.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Default"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyID" integer, "TrackingNumber" text, "EffectiveDate" timestamp, "GiveDate" timestamp,
+               "FamilyName" text, "SecondaryName" text, "StreetAddress" text, "CityState" text, "ZipCode" text, "PrimaryHomePhone" text,
+               "AppealDate1" timestamp, "AppealDate2" timestamp, "CertStartDate" timestamp, "InitialApproval" boolean, "Denied" boolean,
+               "Change" boolean, "Terminated" boolean, "DelinquentFee" boolean, "Given" boolean, "Mailed" boolean, "CertifiedMail" boolean,
+               "OtherDistribution" boolean, "OtherDistributionDesc" text, "HoursText" text, "NOAText" text, "ActionJustification" text,
+               "FamilyFeeType" integer, "PartTimeFee" numeric, "FullTimeFee" numeric, "HourlyFee" numeric, "FeeRateType" text,
+               "FeeRateTypeSpanish" text, "AgencyName" text, "Specialist" text, "HearingAgencyName" text, "HearingAgencyStreetAddress" text,
+               "HearingAgencyCityState" text, "HearingAgencyZip" text, "AppealsContact" text, "AppealsContactInfo" text,
+               "AppealsContactPhone" text, "AppealsContactExtension" text, "HearingAgencyStreetAddress_ZALDEMEX" text,
+               "HearingAgencyCityState_ZALDEMEX" text, "HearingAgencyZip_ZALDEMEX" text, "AppealsContact_ZALDEMEX" text,
+               "AppealsContactPhone_ZALDEMEX" text, "AppealsFax_ZALDEMEX" text, "AppealsEmail_ZALDEMEX" text, "StateDepartment_ZALDEMEX" text,
+               "StateDepartmentDivision_ZALDEMEX" text, "EligibleCPS" boolean, "EligibleCurrentAid" boolean, "EligibleIncome" boolean,
+               "EligibleRisk" boolean, "EligibleHomeless" boolean, "NeedCPS" boolean, "NeedRisk" boolean, "NeedHousing" boolean,
+               "NeedTraining" boolean, "NeedEmployment" boolean, "NeedIncapacitated" boolean, "Image" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n."FamilyNOAID", f."FamilyID", n."TrackingNumber", n."EffectiveDate", n."GiveDate",
+           trim(f."PrimaryFirstName" || ' ' || f."PrimaryLastName"), nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN concat_ws(' ', f."MailAddress1", f."MailAddress2") ELSE concat_ws(' ', f."Address1", f."Address2") END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailCity" || ', ' || f."MailState" ELSE f."City" || ', ' || f."State" END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END, f."PrimaryHomePhone",
+           n."AppealDate", n."AppealDate", f."CertStartDate", coalesce(n."InitialApproval", false), coalesce(n."Denied", false),
+           coalesce(n."Change", false), coalesce(n."Terminated", false), coalesce(n."DelinquentFee", false), coalesce(n."Given", false),
+           coalesce(n."Mailed", false), coalesce(n."CertifiedMail", false), coalesce(n."OtherDistribution", false), n."OtherDistributionDesc",
+           coalesce(n."HoursText", ''), n."NOAText", n."ActionJustification",
+           h."FamilyFeeType", ff."PTFee", ff."FTFee", ff."HourlyFee", rt."RateType", rt."RateType",
+           a."AgencyName", sp."FirstName" || ' ' || sp."LastName", coalesce(a."AgencyHearingName", a."AgencyName"),
+           concat_ws(' ', a."HearingAddress1", a."HearingAddress2"), a."HearingCity" || ', ' || a."HearingState", a."HearingZipCode",
+           a."AppealsContact", concat_ws(' ', a."AppealsContact", a."AppealsContactPhone"), a."AppealsContactPhone", a."AppealsContactExtension",
+           concat_ws(' ', a."HearingAddress1_ZALDEMEX", a."HearingAddress2_ZALDEMEX"), a."HearingCity_ZALDEMEX" || ', ' || a."HearingState_ZALDEMEX",
+           a."HearingZipCode_ZALDEMEX", a."AppealsContact_ZALDEMEX", a."AppealsContactPhone_ZALDEMEX", a."AppealsFax-ZALDEMEX",
+           a."AppealsEmail_ZALDEMEX", a."StateDepartment_ZALDEMEX", a."StateDivision_ZALDEMEX",
+           coalesce(el.cps, false), coalesce(el.aid, false), coalesce(el.income, false), coalesce(el.risk, false), coalesce(el.homeless, false),
+           coalesce(nd.cps, false), coalesce(nd.risk, false), coalesce(nd.housing, false), coalesce(nd.training, false),
+           coalesce(nd.employment, false), coalesce(nd.incapacitated, false), im."Image"
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce(n."EffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tsysFamilyFee" x WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                       AND x."EffectiveDate" <= h."EffectiveDate" ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) ff ON true
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = ff."RateTypeID"
+    LEFT JOIN LATERAL (SELECT bool_or(e."Eligibility" ~* 'protective|cps') cps, bool_or(e."Eligibility" ~* 'aid|calworks|tanf') aid,
+                              bool_or(e."Eligibility" ~* 'income') income, bool_or(e."Eligibility" ~* 'risk') risk,
+                              bool_or(e."Eligibility" ~* 'homeless') homeless
+                       FROM "tlnkFamilyEligibility" x JOIN "tlkpEligibility" e ON e."EligibilityID" = x."EligibilityID"
+                       WHERE x."FamilyID" = f."FamilyID" AND coalesce(x."StartDate", '-infinity') <= coalesce(n."EffectiveDate", now())
+                         AND coalesce(x."StopDate", 'infinity') >= coalesce(n."EffectiveDate", now())) el ON true
+    LEFT JOIN LATERAL (SELECT bool_or(s."NeedStatus" ~* 'protective|cps') cps, bool_or(s."NeedStatus" ~* 'risk') risk,
+                              bool_or(s."NeedStatus" ~* 'hous|homeless') housing, bool_or(s."NeedStatus" ~* 'train|educat|school') training,
+                              bool_or(s."NeedStatus" ~* 'employ|work') employment, bool_or(s."NeedStatus" ~* 'incapacit') incapacitated
+                       FROM "tlnkFamilyNeedStatus" x JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
+                       WHERE x."FamilyID" = f."FamilyID" AND coalesce(x."StartDate", '-infinity') <= coalesce(n."EffectiveDate", now())
+                         AND coalesce(x."StopDate", 'infinity') >= coalesce(n."EffectiveDate", now())) nd ON true
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tlnkFamilyNOAImage" i WHERE i."FamilyNOAID" = n."FamilyNOAID" ORDER BY i."EntryDate" DESC LIMIT 1) im ON true
+    WHERE n."FamilyNOAID" = "criNOAID"
+$$;
+
+-- The schedules a notice names (tlnkFamilyNOAChildSchedule): each child's schedule with its program, provider and
+-- hours a weekday, regular and vacation (payment type 02); a variable schedule says so in place of its days.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ChildSchedule"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "ProgramName" text, "ProgramCode" text, "ProviderName" text, "LOA" boolean,
+               "NOACode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT s."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName" nm, c."BirthDate" bd, coalesce(c."LOA", false) loa,
+               p."ProviderName" pn, pr."ProgramName" prn, pr."ProgramCode" prc, pt."PaymentTypeCode" = '02' vac, coalesce(sd."Variable", false) var, k wd,
+               CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" x WHERE x."ScheduleDetailID" = sd."ScheduleDetailID" AND x."DayID" = k)
+                    THEN sd."Hours" ELSE 0 END h
+        FROM "tlnkFamilyNOAChildSchedule" ns
+        JOIN "tblSchedule" s ON s."ScheduleID" = ns."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+        CROSS JOIN generate_series(1, 7) k
+        WHERE ns."FamilyNOAID" = "criNOAID")
+    SELECT nm, bd, min(prn), min(prc), pn, loa, NULL::text,
+           CASE WHEN bool_or(var AND NOT coalesce(vac, false)) THEN 'Variable' ELSE '' END, CASE WHEN bool_or(var AND vac) THEN 'Variable' ELSE '' END,
+           coalesce(sum(h) FILTER (WHERE wd = 1 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 2 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 3 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 4 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 5 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 6 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 7 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 1 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 2 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 3 AND vac), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 4 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 5 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 6 AND vac), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 7 AND vac), 0)
+    FROM d GROUP BY "ScheduleID", "ChildID", nm, bd, pn, loa
+    ORDER BY bd, nm
+$$;
+
+-- A family letter (NOA type 6): the notice's other text to the family's primary parent at its mailing address, from
+-- the notice's specialist, on the agency's (the first) letterhead with its logo.
+CREATE OR REPLACE FUNCTION "srptFamilyLetter"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("OtherText" text, "NOADate" timestamp, "GreetingHeader" text, "PrimaryFirstName" text, "PrimaryLastName" text,
+               "StreetAddress" text, "CityState" text, "ZipCode" text, "FamilyPhoneNumber" text, "FirstName" text, "LastName" text,
+               "SpecialistTitle" text, "Phone" text, "SpecialistPhone" text, "SpecialistEmail" text, "AgencyName" text,
+               "AgencyAddress1" text, "AgencyAddress2" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyPhoneNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(n."OtherText", n."NOAText"), n."NOADate", 'Dear ' || trim(f."PrimaryFirstName" || ' ' || f."PrimaryLastName") || ':',
+           f."PrimaryFirstName", f."PrimaryLastName",
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN concat_ws(' ', f."MailAddress1", f."MailAddress2") ELSE concat_ws(' ', f."Address1", f."Address2") END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailCity" || ', ' || f."MailState" ELSE f."City" || ', ' || f."State" END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END, f."PrimaryHomePhone",
+           sp."FirstName", sp."LastName", sp."Title", sp."Phone", concat_ws(' x', sp."Phone", sp."Extension"), sp."Email",
+           a."AgencyName", a."Address1", a."Address2", a."City", a."State", a."ZipCode", a."Phone", ai."Image"
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."AgencyID" = a."AgencyID" ORDER BY i."AgencyImageID" LIMIT 1) ai ON true
+    WHERE n."FamilyNOAID" = "criNOAID"
+$$;
