@@ -257,4 +257,61 @@ Public Class ReportsCTests
         ' The letter (type 6) from its specialist.
         AssertPdf(Post("/Reports/FamilyNOAReport/DisplayReport", "ID", (noa + 1).ToString()), "Dear Pat Fam" & T & ":", "Letter " & T, "Sam Spec" & T)
     End Sub
+    ''' <summary>Saves a FENVARIO report's header and accounting over HTTP (division 1, program group 0, the fiscal year of March 2026).</summary>
+    Private Sub SaveHeaderAndAccounting(controller As String, ParamArray accounting As String())
+        Site.Post("/Reports/" & controller & "/SaveHeader/1", "ProgramGroupID", "0", "AgencyName", "Agency " & T, "County", "County " & T)
+        Assert.Contains("name=""FiscalYear"" value=""07/01/2025""", Site.Post("/Reports/" & controller & "/AccountingEntry", "DivisionID", "1",
+                        "StartDate", "03/01/2026", "StopDate", "03/31/2026", "ProgramGroupID", "0"))
+        Site.Post("/Reports/" & controller & "/SaveAccounting/1", {"FiscalYear", "07/01/2025", "ProgramGroupID", "0"}.Concat(accounting).ToArray())
+    End Sub
+
+    ''' <summary>The criteria of the FENVARIO reports for our provider in March 2026; DataSource 0 counts the days scheduled, 1 those attended.</summary>
+    Private Function Fenvario(controller As String, action As String, dataSource As String) As String
+        Return Report("/Reports/" & controller & "/" & action, "DivisionID", "1", "StartDate", "03/01/2026", "StopDate", "03/31/2026", "AgencyOwnedCenter", "1",
+                      "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "ClassroomID", "0", "DataSource", dataSource, "ChildID", "0",
+                      "Certified", "2", "TANF", "2", "SortBy", "0", "GroupByClassroom", "0")
+    End Function
+
+    <Fact>
+    Public Sub J166_FENVARIO8501DortanorWithHeaderAndAccounting()
+        SaveHeaderAndAccounting("FENVARIO8501DORTANORReport", "SectionIIIHeadStartPrior", "100", "SectionIIIHeadStartCurrent", "25.5",
+                                "SectionIVCertificatedSalariesCurrent", "1000", "SectionIVClassifiedSalariesCurrent", "500", "SectionIVIndirectCostsPercentage", "12.5")
+        ' Scheduled: 42 weekdays in January and February (the fiscal year before March), 22 in March; Head Start 100 + 25.50.
+        AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayReport", "0"), "Agency " & T, "County " & T, "42", "22", "100.0000", "125.5000")
+        ' Attended in March: a full-time day (8 hours) and a three-quarter day (5 hours).
+        AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000", "5.0000", "Attended")
+        Assert.Equal("125.5000,1500.0000,0.1250", Sql("SELECT concat_ws(',', ""SectionIIITotalRevenueTotal"", ""SectionIVTotalStaffCostCurrent"", ""SectionIVIndirectCostsPercentage"") " &
+                     "FROM ""srptFENVARIO8501DORTANOR""('2026-03-01', '2026-03-31', 1, 1, 0, 0, " & Prov & ", 0, false, false)"))
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FENVARIO8501DORTANORReport/DisplayReport", "DivisionID", "1",
+                        "StartDate", "03/31/2026", "StopDate", "03/01/2026", "AgencyOwnedCenter", "1", "DataSource", "0"))
+    End Sub
+
+    <Fact>
+    Public Sub J167_FENVARIO8501()
+        SaveHeaderAndAccounting("FENVARIO8501Report", "SectionIIITransferFromReserveGeneralCurrent", "40", "SectionIIITransferFromReserveProfessionalDevelopmentCurrent", "2")
+        AssertPdf(Fenvario("FENVARIO8501Report", "DisplayReport", "0"), "Agency " & T, "42", "22", "40.0000", "42.0000")
+        ' Scheduled in March: 21 full-time days and the three-quarter one attended.
+        AssertPdf(Fenvario("FENVARIO8501Report", "DisplayDetailReport", "0"), "Kid" & T & ", Kim", "21")
+    End Sub
+
+    <Fact>
+    Public Sub J168_FENVARIO9500AP()
+        ' Our family alone in a division of its own, in Stage 2 from Stage 1, its Stage 2 ending in May.
+        Dim division = Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & ", ""Stage1Date"" = '2024-01-01', ""Stage2Date"" = '2025-01-01', ""Stage2Stop"" = '2026-05-31' WHERE ""FamilyID"" = " & Fam)
+        ' February's payment (1234.56, one child) is in the fiscal year before March; the child's Stage 2 times out in the third month.
+        AssertPdf(Report("/Reports/FENVARIO9500APReport/DisplayReport", "DivisionID", division.ToString(), "Month", "3", "Year", "2026", "DataSource", "1"),
+                  "3/31", "1234.5600")
+        Assert.Equal("1234.5600,0,1,1,1", Sql("SELECT concat_ws(',', ""Stage2PaymentPrior"", ""Stage2PaymentCurrent"", ""Stage2TransferFromStage1Prior"", " &
+                     """Stage2PaymentChildrenPrior"", ""Stage2ChildrenTimeOutMonth3"") FROM ""srptFENVARIO9500AP""(" & division & ", '2026-03-01', '2026-03-31', 1, false)"))
+    End Sub
+
+    <Theory>
+    <InlineData("FENVARIO9500AttendanceReport")>
+    <InlineData("FENVARIO9500DORTANORReport")>
+    Public Sub J169_J170_FENVARIO9500(controller As String)
+        SaveHeaderAndAccounting(controller, "SectionIIIHeadStartCurrent", "7.25")
+        AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
+        AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
+    End Sub
 End Class

@@ -1324,3 +1324,290 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."AgencyID" = a."AgencyID" ORDER BY i."AgencyImageID" LIMIT 1) ai ON true
     WHERE n."FamilyNOAID" = "criNOAID"
 $$;
+
+-- FENVARIO 8501 and 9500 fiscal/attendance reports (J166-J170). One row shape serves the four layouts: a line of days
+-- of enrollment, then the accounting entered for the fiscal year (Prior/Current as entered, Total their sum, and the
+-- subtotals that the form adds up). db.sh drops the functions before loading, so the type is made again here.
+DROP TYPE IF EXISTS "rptcFENVARIOFiscalRow" CASCADE;
+CREATE TYPE "rptcFENVARIOFiscalRow" AS ( "Certified" boolean, "Section" text, "ChildHeader" text, "Description" text, "MentalHealthCare" boolean, 
+"AdjustmentFactor" numeric, "PriorPeriod" bigint, "DaysOfEnrollment" bigint, "MonthEnding" text, "YearEnding" text, "PriorPeriodDaysOfOperation" 
+bigint, "CurrentDaysOfOperation" bigint, "TotalDaysOfOperation" bigint, "PriorPeriodDaysOfAttendance" bigint, "CurrentDaysOfAttendance" bigint, 
+"TotalDaysOfAttendance" bigint, "GrandTotalPriorDaysOfOperation" bigint, "GrandTotalCurrentDaysOfOperation" bigint, "GrandTotalDaysOfOperation" 
+bigint, "GrandTotalPriorDaysOfAttendance" bigint, "GrandTotalCurrentDaysOfAttendance" bigint, "GrandTotalDaysOfAttendance" bigint, 
+"SectionIIIRestrictedIncomeOtherDescription" text, "SectionIIIUnrestrictedIncomeOtherDescription" text, "SectionVOtherDescription" text, 
+"SectionVOther2Description" text, "SectionIVIndirectCostsPercentage" numeric, "SectionIVTotalStaffCostPrior" numeric, 
+"SectionIVTotalStaffCostCurrent" numeric, "SectionIVTotalStaffCostTotal" numeric, "SectionIIITransferFromReserveSubtotalPrior" numeric, 
+"SectionIIITransferFromReserveSubtotalCurrent" numeric, "SectionIIITransferFromReserveSubtotalTotal" numeric, 
+"SectionIIIRestrictedIncomeSubtotalPrior" numeric, "SectionIIIRestrictedIncomeSubtotalCurrent" numeric, "SectionIIIRestrictedIncomeSubtotalTotal" 
+numeric, "SectionIIIFamilyFeesForCertifiedChildrenPrior" numeric, "SectionIIIFamilyFeesForCertifiedChildrenCurrent" numeric, 
+"SectionIIIFamilyFeesForCertifiedChildrenTotal" numeric, "SectionIIIInterestEarnedOnChildDevPrior" numeric, 
+"SectionIIIInterestEarnedOnChildDevCurrent" numeric, "SectionIIIInterestEarnedOnChildDevTotal" numeric, "SectionIVStartUpExpensesPrior" numeric, 
+"SectionIVStartUpExpensesCurrent" numeric, "SectionIVStartUpExpensesTotal" numeric, "SectionIVTotalAdministrativeCostPrior" numeric, 
+"SectionIVTotalAdministrativeCostCurrent" numeric, "SectionIVTotalAdministrativeCostTotal" numeric, "SectionVTotalSupplementalRevenuePrior" numeric, 
+"SectionVTotalSupplementalRevenueCurrent" numeric, "SectionVTotalSupplementalRevenueTotal" numeric, "SectionVEnhancementFundingPrior" numeric, 
+"SectionVEnhancementFundingCurrent" numeric, "SectionVEnhancementFundingTotal" numeric, "SectionVITotalSupplementalExpensesPrior" numeric, 
+"SectionVITotalSupplementalExpensesCurrent" numeric, "SectionVITotalSupplementalExpensesTotal" numeric, "SectionVOtherPrior" numeric, 
+"SectionVOtherCurrent" numeric, "SectionVOtherTotal" numeric, "SectionVICertificatedSalariesPrior" numeric, "SectionVICertificatedSalariesCurrent" 
+numeric, "SectionVICertificatedSalariesTotal" numeric, "SectionVIClassifiedSalariesPrior" numeric, "SectionVIClassifiedSalariesCurrent" numeric, 
+"SectionVIClassifiedSalariesTotal" numeric, "SectionVIEmployeeBenefitsPrior" numeric, "SectionVIEmployeeBenefitsCurrent" numeric, 
+"SectionVIEmployeeBenefitsTotal" numeric, "SectionVIBooksAndSuppliesPrior" numeric, "SectionVIBooksAndSuppliesCurrent" numeric, 
+"SectionVIBooksAndSuppliesTotal" numeric, "SectionVIServicesAndOtherOperatingExpensesPrior" numeric, 
+"SectionVIServicesAndOtherOperatingExpensesCurrent" numeric, "SectionVIServicesAndOtherOperatingExpensesTotal" numeric, 
+"SectionVIEquipmentCapitalOutlayPrior" numeric, "SectionVIEquipmentCapitalOutlayCurrent" numeric, "SectionVIEquipmentCapitalOutlayTotal" numeric, 
+"SectionVIDepreciationOrUseAllowancePrior" numeric, "SectionVIDepreciationOrUseAllowanceCurrent" numeric, "SectionVIDepreciationOrUseAllowanceTotal" 
+numeric, "SectionVIIndirectCostsPrior" numeric, "SectionVIIndirectCostsCurrent" numeric, "SectionVIIndirectCostsTotal" numeric, 
+"SectionVINonreimbursableCapitalOutlayPrior" numeric, "SectionVINonreimbursableCapitalOutlayCurrent" numeric, 
+"SectionVINonreimbursableCapitalOutlayTotal" numeric, "SectionVOther2Prior" numeric, "SectionVOther2Current" numeric, "SectionVOther2Total" numeric, 
+"SectionIIIFamilyFeesForNoncertifiedChildrenPrior" numeric, "SectionIIIFamilyFeesForNoncertifiedChildrenCurrent" numeric, 
+"SectionIIIFamilyFeesForNoncertifiedChildrenTotal" numeric, "SectionIIIChildNutritionProgramsPrior" numeric, 
+"SectionIIIChildNutritionProgramsCurrent" numeric, "SectionIIIChildNutritionProgramsTotal" numeric, 
+"SectionIIITransferFromReserveProfessionalDevelopmentPrior" numeric, "SectionIIITransferFromReserveProfessionalDevelopmentCurrent" numeric, 
+"SectionIIITransferFromReserveProfessionalDevelopmentTotal" numeric, "SectionIIICountyMaintenanceOfEffortPrior" numeric, 
+"SectionIIICountyMaintenanceOfEffortCurrent" numeric, "SectionIIICountyMaintenanceOfEffortTotal" numeric, "SectionIIIRestrictedIncomeOtherPrior" 
+numeric, "SectionIIIRestrictedIncomeOtherCurrent" numeric, "SectionIIIRestrictedIncomeOtherTotal" numeric, "SectionIVTotalReimbursableExpensesPrior" 
+numeric, "SectionIVTotalReimbursableExpensesCurrent" numeric, "SectionIVTotalReimbursableExpensesTotal" numeric, "SectionIVCertificatedSalariesPrior" 
+numeric, "SectionIVCertificatedSalariesCurrent" numeric, "SectionIVCertificatedSalariesTotal" numeric, "SectionIVClassifiedSalariesPrior" numeric, 
+"SectionIVClassifiedSalariesCurrent" numeric, "SectionIVClassifiedSalariesTotal" numeric, "SectionIVEmployeeBenefitsPrior" numeric, 
+"SectionIVEmployeeBenefitsCurrent" numeric, "SectionIVEmployeeBenefitsTotal" numeric, "SectionIVBooksAndSuppliesPrior" numeric, 
+"SectionIVBooksAndSuppliesCurrent" numeric, "SectionIVBooksAndSuppliesTotal" numeric, "SectionIVServicesAndOtherOperatingExpensesPrior" numeric, 
+"SectionIVServicesAndOtherOperatingExpensesCurrent" numeric, "SectionIVServicesAndOtherOperatingExpensesTotal" numeric, 
+"SectionIVOtherApprovedCapitalOutlayPrior" numeric, "SectionIVOtherApprovedCapitalOutlayCurrent" numeric, "SectionIVOtherApprovedCapitalOutlayTotal" 
+numeric, "SectionIVNewEquipmentPrior" numeric, "SectionIVNewEquipmentCurrent" numeric, "SectionIVNewEquipmentTotal" numeric, 
+"SectionIVEquipmentReplacementPrior" numeric, "SectionIVEquipmentReplacementCurrent" numeric, "SectionIVEquipmentReplacementTotal" numeric, 
+"SectionIVDepreciationOrUseAllowancePrior" numeric, "SectionIVDepreciationOrUseAllowanceCurrent" numeric, "SectionIVDepreciationOrUseAllowanceTotal" 
+numeric, "SectionIVIndirectCostsPrior" numeric, "SectionIVIndirectCostsCurrent" numeric, "SectionIVIndirectCostsTotal" numeric, 
+"SectionIVBudgetImpasseCreditPrior" numeric, "SectionIVBudgetImpasseCreditCurrent" numeric, "SectionIVBudgetImpasseCreditTotal" numeric, 
+"SectionIVDirectPaymentsToProvidersPrior" numeric, "SectionIVDirectPaymentsToProvidersCurrent" numeric, "SectionIVDirectPaymentsToProvidersTotal" 
+numeric, "SectionIIITransferFromReserveGeneralPrior" numeric, "SectionIIITransferFromReserveGeneralCurrent" numeric, 
+"SectionIIITransferFromReserveGeneralTotal" numeric, "SectionIIIHeadStartPrior" numeric, "SectionIIIHeadStartCurrent" numeric, 
+"SectionIIIHeadStartTotal" numeric, "SectionIIIUnrestrictedIncomeOtherPrior" numeric, "SectionIIIUnrestrictedIncomeOtherCurrent" numeric, 
+"SectionIIIUnrestrictedIncomeOtherTotal" numeric, "SectionIIITotalRevenuePrior" numeric, "SectionIIITotalRevenueCurrent" numeric, 
+"SectionIIITotalRevenueTotal" numeric, "SectionIIITransferFromReservePrior" numeric, "SectionIIITransferFromReserveCurrent" numeric, 
+"SectionIIITransferFromReserveTotal" numeric ); 
+DROP TYPE IF EXISTS "rptcFENVARIODetailRow" CASCADE;
+CREATE TYPE "rptcFENVARIODetailRow" AS ("ProviderID" integer, "ProviderName" text, "ProgramID" integer, "ClassroomID" integer,
+    "ChildName" text, "AgeGroup" text, "AgeGroupCode" text, "SpecialNeeds" text, "CareTimeCode" text, "EnrolledStatus" text,
+    "Certified" boolean, "TANF" boolean, "MentalHealthCare" boolean, "MentalHealthCareDescription" text, "AdjustmentFactor" numeric,
+    "Hours" numeric, "Month1" bigint, "Month2" bigint, "Month3" bigint, "Month4" bigint, "Month5" bigint, "Month6" bigint,
+    "CalculatedRevenue" numeric, "AgencyName" text, "Group1_ID" integer, "Group1_Value" text, "Group1_Header" text,
+    "Group2_ID" integer, "Group2_Value" text, "Group2_Header" text, "Group3_ID" integer, "Group3_Value" text, "Group3_Header" text,
+    "FilterDivision" text, "FilterStartDate" text, "FilterStopDate" text, "FilterAgencyOwned" text, "FilterProgramGroup" text,
+    "FilterProgram" text, "FilterProvider" text, "FilterClassroom" text, "FilterChildID" text, "FilterCertified" text,
+    "FilterSortChildBy" text, "FilterGroupByClassroom" text, "FilterTANF" text, "FilterTANFStartDate" text, "FilterTANFStopDate" text);
+
+-- The start of the fiscal year holding a date: the option ProjectionStart's month and day (July 1st without it), as
+-- CalculateFiscalYear keys the accounting entries.
+CREATE OR REPLACE FUNCTION "rptcFiscalStart"(d timestamp) RETURNS timestamp LANGUAGE sql STABLE AS $$
+    SELECT make_date(extract(year FROM d)::int - CASE WHEN extract(month FROM d) < extract(month FROM o) THEN 1 ELSE 0 END,
+                     extract(month FROM o)::int, extract(day FROM o)::int)::timestamp
+    FROM (SELECT coalesce((SELECT to_date("OptionValue", 'MM/DD/YYYY') FROM "tlkpOption" WHERE "OptionName" = 'ProjectionStart' LIMIT 1),
+                          DATE '2000-07-01') o) x
+$$;
+
+-- The scheduled weekdays (reports_a's rptaAttendanceDays) from the fiscal year's start to e of the children selected
+-- (AgencyOwnedCenter 1: agency-owned centers only), each with its family's certification, its classroom's mental
+-- health flag, its schedule's age group and the child's special need then (code, name, adjustment factor) and the
+-- CDE time category of the day (attended: its hours; else the schedule's).
+CREATE OR REPLACE FUNCTION "rptcFENVARIODays"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer, cls integer)
+RETURNS TABLE (d date, cur boolean, "ChildID" integer, "ProviderID" integer, "ProgramID" integer, "ClassroomID" integer, "Attended" boolean,
+               "Hours" numeric, cert boolean, onaid boolean, mh boolean, agcode text, agname text, needcode text, needname text, factor numeric, care text)
+LANGUAGE sql STABLE AS $$
+    SELECT x.d, x.d >= s::date, x."ChildID", x."ProviderID", x."ProgramID", x."ClassroomID", x."Attended", x."Hours",
+           coalesce(f."Certified", false), coalesce(f."OnAid", false), coalesce(cl."MentalHealthCare", false), ag."AgeGroupCode", ag."AgeGroup",
+           sn."SpecialNeedCode", sn."SpecialNeed", sn."AdjustmentFactor",
+           CASE WHEN h >= 10.5 THEN 'FTP' WHEN h >= 6.5 THEN 'FT' WHEN h >= 4 THEN 'TQT' ELSE 'HT' END
+    FROM "rptaAttendanceDays"("rptcFiscalStart"(s), e, div, 0, prov, cls, pg, prog, 1) x
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    JOIN "tblSchedule" sc ON sc."ScheduleID" = x."ScheduleID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    LEFT JOIN "tlkpAgeGroup" ag ON ag."AgeGroupID" = sc."AgeGroupID"
+    LEFT JOIN LATERAL (SELECT n.* FROM "tlnkChildSpecialNeed" cs JOIN "tlkpSpecialNeed" n ON n."SpecialNeedID" = cs."SpecialNeedID"
+                       WHERE cs."ChildID" = x."ChildID" AND x.d BETWEEN coalesce(cs."StartDate", '-infinity') AND coalesce(cs."StopDate", 'infinity')
+                       ORDER BY n."AdjustmentFactor" DESC NULLS LAST LIMIT 1) sn ON true
+    CROSS JOIN LATERAL (SELECT CASE WHEN x."Attended" THEN x."Hours"
+                                    ELSE (SELECT sd."Hours" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) END h) hh
+    WHERE (coalesce(prog, 0) = 0 OR x."ProgramID" = prog) AND (coalesce(pg, 0) = 0 OR p."ProgramGroupID" = pg)
+      AND (coalesce(aoc, 0) <> 1 OR pr."AgencyOwnedCenter")
+$$;
+
+-- The fiscal report's rows: a line per family certification, category (the child's special need, else the schedule's
+-- age group), classroom mental health flag and adjustment factor with its days of enrollment before StartDate in the
+-- fiscal year and from StartDate to StopDate (attendance true: the days attended; false: the days scheduled), the
+-- days of operation (days any child attended) and of attendance, and the accounting (acc: the entry's row as json).
+CREATE OR REPLACE FUNCTION "rptcFENVARIOFiscal"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer,
+    cls integer, attendance boolean, acc jsonb)
+RETURNS SETOF "rptcFENVARIOFiscalRow" LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT * FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls) WHERE NOT coalesce(attendance, false) OR "Attended"),
+    tot AS (SELECT count(DISTINCT d) FILTER (WHERE NOT cur AND "Attended") po, count(DISTINCT d) FILTER (WHERE cur AND "Attended") co,
+                   count(*) FILTER (WHERE NOT cur AND "Attended") pa, count(*) FILTER (WHERE cur AND "Attended") ca
+            FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls)),
+    parts(n, c) AS (VALUES ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIIChildNutritionPrograms'), ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIICountyMaintenanceOfEffort'),
+        ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIIRestrictedIncomeOther'), ('SectionIIITransferFromReserveSubtotal', 'SectionIIITransferFromReserveGeneral'),
+        ('SectionIIITransferFromReserveSubtotal', 'SectionIIITransferFromReserveProfessionalDevelopment'),
+        ('SectionIVTotalStaffCost', 'SectionIVCertificatedSalaries'), ('SectionIVTotalStaffCost', 'SectionIVClassifiedSalaries'), ('SectionIVTotalStaffCost', 'SectionIVEmployeeBenefits'),
+        ('SectionVTotalSupplementalRevenue', 'SectionVEnhancementFunding'), ('SectionVTotalSupplementalRevenue', 'SectionVOther'), ('SectionVTotalSupplementalRevenue', 'SectionVOther2')),
+    lines(n, c) AS (SELECT * FROM parts
+        UNION ALL SELECT 'SectionIIITotalRevenue', c FROM unnest(ARRAY['SectionIIIChildNutritionPrograms', 'SectionIIICountyMaintenanceOfEffort', 'SectionIIIRestrictedIncomeOther',
+            'SectionIIITransferFromReserve', 'SectionIIITransferFromReserveGeneral', 'SectionIIITransferFromReserveProfessionalDevelopment', 'SectionIIIFamilyFeesForCertifiedChildren',
+            'SectionIIIInterestEarnedOnChildDev', 'SectionIIIApportionmentPayments', 'SectionIIIFamilyFeesForNoncertifiedChildren', 'SectionIIIHeadStart', 'SectionIIIUnrestrictedIncomeOther']) c
+        UNION ALL SELECT 'SectionIVTotalReimbursableExpenses', c FROM unnest(ARRAY['SectionIVDirectPaymentsToProviders', 'SectionIVCertificatedSalaries', 'SectionIVClassifiedSalaries',
+            'SectionIVEmployeeBenefits', 'SectionIVBooksAndSupplies', 'SectionIVServicesAndOtherOperatingExpenses', 'SectionIVOtherApprovedCapitalOutlay', 'SectionIVNewEquipment',
+            'SectionIVEquipmentReplacement', 'SectionIVDepreciationOrUseAllowance', 'SectionIVStartUpExpenses', 'SectionIVIndirectCosts']) c
+        UNION ALL SELECT 'SectionVITotalSupplementalExpenses', c FROM unnest(ARRAY['SectionVICertificatedSalaries', 'SectionVIClassifiedSalaries', 'SectionVIEmployeeBenefits',
+            'SectionVIBooksAndSupplies', 'SectionVIServicesAndOtherOperatingExpenses', 'SectionVIEquipmentCapitalOutlay', 'SectionVIDepreciationOrUseAllowance',
+            'SectionVIIndirectCosts', 'SectionVINonreimbursableCapitalOutlay', 'SectionVIOther']) c),
+    a AS (SELECT coalesce(acc, '{}') || coalesce((SELECT jsonb_object_agg(l.n || p, (SELECT sum(coalesce((acc ->> (c || p))::numeric, 0)) FROM lines WHERE lines.n = l.n))
+                                                  FROM (SELECT DISTINCT n FROM lines) l, unnest(ARRAY['Prior', 'Current']) p), '{}') j),
+    acct AS (SELECT a.j || coalesce((SELECT jsonb_object_agg(left(k, -5) || 'Total', coalesce((a.j ->> k)::numeric, 0) + coalesce((a.j ->> (left(k, -5) || 'Current'))::numeric, 0))
+                                     FROM jsonb_object_keys(a.j) k WHERE k LIKE 'Section%Prior'), '{}') j FROM a)
+    SELECT (jsonb_populate_record(NULL::"rptcFENVARIOFiscalRow", acct.j || jsonb_build_object(
+               'Certified', l.cert, 'Section', l.sec, 'ChildHeader', '', 'Description', l.descr, 'MentalHealthCare', l.mh, 'AdjustmentFactor', l.factor,
+               'PriorPeriod', l.prior, 'DaysOfEnrollment', l.cur, 'MonthEnding', trim(to_char(e, 'Month')), 'YearEnding', to_char(e, 'YYYY'),
+               'PriorPeriodDaysOfOperation', tot.po, 'CurrentDaysOfOperation', tot.co, 'TotalDaysOfOperation', tot.po + tot.co,
+               'PriorPeriodDaysOfAttendance', tot.pa, 'CurrentDaysOfAttendance', tot.ca, 'TotalDaysOfAttendance', tot.pa + tot.ca,
+               'GrandTotalPriorDaysOfOperation', tot.po, 'GrandTotalCurrentDaysOfOperation', tot.co, 'GrandTotalDaysOfOperation', tot.po + tot.co,
+               'GrandTotalPriorDaysOfAttendance', tot.pa, 'GrandTotalCurrentDaysOfAttendance', tot.ca, 'GrandTotalDaysOfAttendance', tot.pa + tot.ca))).*
+    FROM (SELECT cert, coalesce(needcode, agcode, '00') sec, coalesce(needname, agname, 'Children') descr, mh, coalesce(factor, 1) factor,
+                 count(*) FILTER (WHERE NOT cur) prior, count(*) FILTER (WHERE cur) cur
+          FROM x GROUP BY 1, 2, 3, 4, 5) l, tot, acct
+    ORDER BY l.cert DESC, l.sec, l.mh, l.factor
+$$;
+
+-- The detail listing: a line per child, provider, program, classroom and CDE time category with its days in each of
+-- the six months of StartDate's term (January to June, or July to December; attendance true: attended; false: scheduled), hours, adjustment factor and the
+-- revenue they earn at the program's reimbursement rate; Certified and TANF 1/0 keep the certified / on-aid
+-- families or the others (2 all); grouped by provider, then classroom (GroupByClassroom 1) or program, then age group.
+CREATE OR REPLACE FUNCTION "rptcFENVARIODetail"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer,
+    cls integer, child integer, certified integer, sortby integer, byclass integer, attendance boolean, tanf integer, ts timestamp, te timestamp)
+RETURNS SETOF "rptcFENVARIODetailRow" LANGUAGE sql STABLE AS $$
+    SELECT x."ProviderID", pr."ProviderName", x."ProgramID", x."ClassroomID", c."LastName" || ', ' || c."FirstName", x.agname, x.agcode, x.needcode,
+           x.care, CASE WHEN bool_or(x."Attended") THEN 'Attended' ELSE 'Enrolled' END, x.cert, x.onaid, x.mh,
+           CASE WHEN x.mh THEN 'Mental Health Care' ELSE '' END, coalesce(x.factor, 1), sum(x."Hours"),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '1 month'),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '2 month'), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '3 month'),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '4 month'), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '5 month'),
+           count(*) * coalesce(x.factor, 1) * coalesce(p."ReimbursementRate", 0),
+           (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1),
+           x."ProviderID", pr."ProviderName", 'Provider',
+           CASE WHEN byclass = 1 THEN x."ClassroomID" ELSE x."ProgramID" END, CASE WHEN byclass = 1 THEN cl."ClassName" ELSE p."ProgramName" END,
+           CASE WHEN byclass = 1 THEN 'Classroom' ELSE 'Program' END, 0, coalesce(x.agname, ''), 'Age Group',
+           div::text, s::date::text, e::date::text, aoc::text, pg::text, prog::text, prov::text, cls::text, child::text, certified::text,
+           sortby::text, byclass::text, tanf::text, ts::date::text, te::date::text
+    FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls) x
+    CROSS JOIN (SELECT make_date(extract(year FROM s)::int, CASE WHEN extract(month FROM s) < 7 THEN 1 ELSE 7 END, 1)::timestamp m) t
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    WHERE x.cur AND (NOT coalesce(attendance, false) OR x."Attended") AND (coalesce(child, 0) = 0 OR x."ChildID" = child)
+      AND (coalesce(certified, 2) = 2 OR x.cert = (certified = 1)) AND (coalesce(tanf, 2) = 2 OR x.onaid = (tanf = 1))
+    GROUP BY x."ProviderID", pr."ProviderName", x."ProgramID", x."ClassroomID", c."ChildID", x.agname, x.agcode, x.needcode, x.care, x.cert, x.onaid,
+             x.mh, x.factor, p."ReimbursementRate", cl."ClassName", p."ProgramName"
+    ORDER BY pr."ProviderName", 28, CASE WHEN sortby = 1 THEN c."FirstName" ELSE c."LastName" END, 5, x.care
+$$;
+
+-- The fiscal reports as called: the 8501 (and its DORTANOR variant) with DataSource as a bit, the 9500 by center and
+-- its DORTANOR variant (DataSource as a number); the county (_SanMateo) procedures run the same rows, the layout
+-- differs. Each reads the accounting entered for its fiscal year, division and program group. The detail listings as
+-- called: the Enrollment procedures count the days scheduled, the Attendance ones the days attended. (The row types'
+-- DROP ... CASCADE above drops these before they are made again.)
+DO $$
+DECLARE
+    r record;
+    p8501 text := '"criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0, '
+        || '"criAgencyOwnedCenter" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, '
+        || '"criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0';
+    p9500 text := '"criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, '
+        || '"criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, '
+        || '"criClassroomID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1, "criLatchkey" integer DEFAULT 0';
+    args text := '"criStartDate", "criStopDate", "criDivisionID", "criAgencyOwnedCenter", "criProgramGroupID", "criProgramID", "criProviderID", "criClassroomID"';
+    det text := '"criChildID" integer DEFAULT 0, "criCertified" integer DEFAULT 2, "criSortChildBy" integer DEFAULT 0, "criGroupByClassroom" integer DEFAULT 0, '
+        || '"criGroupAsMainReport" boolean DEFAULT false, "criTANF" integer DEFAULT 2, "criTANFStartDate" timestamp DEFAULT NULL, "criTANFStopDate" timestamp DEFAULT NULL';
+BEGIN
+    FOR r IN SELECT * FROM (VALUES ('srptFENVARIO8501', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501_Accounting', '"criOption"'),
+            ('srptFENVARIO8501_SanMateo', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501_Accounting', '"criOption"'),
+            ('srptFENVARIO8501DORTANOR', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501DORTANOR_Accounting', '"criOption"'),
+            ('srptFENVARIO8501DORTANOR_SanMateo', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501DORTANOR_Accounting', '"criOption"'),
+            ('srptFENVARIO9500_Center', p9500 || ', "criOption" boolean DEFAULT false', 'tblFENVARIO9500_Accounting', '"criOption"'),
+            ('srptFENVARIO9500DORTANOR', p9500 || ', "criOption" integer DEFAULT 0', 'tblFENVARIO9500DORTANOR_Accounting', '"criOption" <> 0'),
+            ('srptFENVARIO9500DORTANOR_SanMateo', p9500 || ', "criOption" integer DEFAULT 0', 'tblFENVARIO9500DORTANOR_Accounting', '"criOption" <> 0')) v(n, params, tbl, att) LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I(%s) RETURNS SETOF "rptcFENVARIOFiscalRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFENVARIOFiscal"(%s, coalesce(%s, false), (SELECT to_jsonb(a) FROM %I a WHERE a."FiscalYear" = "rptcFiscalStart"("criStartDate")
+                AND a."DivisionID" = "criDivisionID" AND a."ProgramGroupID" = coalesce("criProgramGroupID", 0))) $f$', r.n, r.params, args, r.att, r.tbl);
+    END LOOP;
+    FOR r IN SELECT * FROM (VALUES ('srptEnrollment_8501', p8501, 'false'), ('srptEnrollment_8501_SanMateo', p8501, 'false'),
+            ('srptEnrollment_8501DORTANOR', p8501, 'false'), ('srptEnrollment_8501DORTANOR_SanMateo', p8501, 'false'),
+            ('srptAttendance_8501', p8501, 'true'), ('srptAttendance_8501_SanMateo', p8501, 'true'), ('srptAttendance_8501DORTANOR', p8501, 'true'),
+            ('srptAttendance_8501DORTANOR_SanMateo', p8501, 'true'), ('srptEnrollment', p9500 || ', "criDataSource" boolean DEFAULT false', 'false'),
+            ('srptAttendance', p9500, 'true'), ('srptEnrollmentDORTANOR', p9500 || ', "criDataSource" integer DEFAULT 0', 'false'),
+            ('srptAttendanceDORTANOR', p9500, 'true')) v(n, params, att) LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I(%s, %s) RETURNS SETOF "rptcFENVARIODetailRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFENVARIODetail"(%s, "criChildID", "criCertified", "criSortChildBy", "criGroupByClassroom", %s, "criTANF",
+                "criTANFStartDate", "criTANFStopDate") $f$', r.n, r.params, det, args, r.att);
+    END LOOP;
+END
+$$;
+
+-- FENVARIO 9500-AP for a month (J168): the payments of the current (1) or archived (2) ledger by service month (by
+-- issue date with UseIssueDate) to families in Stage 2 or Stage 3 then (tblFamily's stage dates), in the month
+-- (Current) and earlier in its fiscal year (Prior): amounts and children paid; Stage 2 children transferred from
+-- Stage 1 (a Stage 1 date) or not; and the Stage 2 children whose Stage 2 stops in the report month and each of the
+-- eleven after it. Header: the first agency's name and county, the division's 9500 analyst.
+CREATE OR REPLACE FUNCTION "srptFENVARIO9500AP"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criDataSource" integer DEFAULT 1, "criUseIssueDate" boolean DEFAULT false)
+RETURNS TABLE ("ReportYear" integer, "ReportMonth" integer, "ReportDay" integer, "HQCounty" text, "ServiceCounty" text, "Agency" text,
+               "FENVARIOAnalyst" text, "Stage2ServicesStatePrior" numeric, "Stage2ServicesStateCurrent" numeric,
+               "Stage2ServicesFederalPrior" numeric, "Stage2ServicesFederalCurrent" numeric, "Stage2TransferFromStage1Prior" bigint,
+               "Stage2TransferFromStage1Current" bigint, "Stage2NonTransferFromStage1Prior" bigint, "Stage2NonTransferFromStage1Current" bigint,
+               "Stage2PaymentPrior" numeric, "Stage2PaymentCurrent" numeric, "Stage2PaymentChildrenPrior" bigint, "Stage2PaymentChildrenCurrent" bigint,
+               "InsufficientFundsCurrent" bigint, "EnrollIfFundsCurrent" bigint,
+               "Stage3ServicesStatePrior" numeric, "Stage3ServicesStateCurrent" numeric, "Stage3ServicesFederalPrior" numeric,
+               "Stage3ServicesFederalCurrent" numeric, "Stage3PaymentPrior" numeric, "Stage3PaymentCurrent" numeric,
+               "Stage3PaymentChildrenPrior" bigint, "Stage3PaymentChildrenCurrent" bigint, "Comments" text,
+               "Stage2ChildrenTimeOutReportMonth" bigint, "Stage2ChildrenTimeOutMonth2" bigint, "Stage2ChildrenTimeOutMonth3" bigint,
+               "Stage2ChildrenTimeOutMonth4" bigint, "Stage2ChildrenTimeOutMonth5" bigint, "Stage2ChildrenTimeOutMonth6" bigint,
+               "Stage2ChildrenTimeOutMonth7" bigint, "Stage2ChildrenTimeOutMonth8" bigint, "Stage2ChildrenTimeOutMonth9" bigint,
+               "Stage2ChildrenTimeOutMonth10" bigint, "Stage2ChildrenTimeOutMonth11" bigint, "Stage2ChildrenTimeOutMonth12" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT x."ChildID", x."Total", x.d >= "criStartDate" cur,
+               f."Stage2Date" <= x."StartDate" AND coalesce(f."Stage2Stop", 'infinity') >= x."StartDate" s2,
+               f."Stage3Date" <= x."StartDate" AND coalesce(f."Stage3Stop", 'infinity') >= x."StartDate" s3, f."Stage1Date" IS NOT NULL t1
+        FROM (SELECT a."ChildID", a."FamilyID", a."Total", a."StartDate", a."Void", CASE WHEN "criUseIssueDate" THEN a."IssueDate" ELSE a."StartDate" END d
+              FROM "tblAPLedger" a WHERE coalesce("criDataSource", 1) <> 2
+              UNION ALL
+              SELECT a."ChildID", a."FamilyID", a."Total", a."StartDate", a."Void", CASE WHEN "criUseIssueDate" THEN a."IssueDate" ELSE a."StartDate" END
+              FROM "tarcAPLedger" a WHERE coalesce("criDataSource", 1) = 2) x
+        JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        WHERE NOT coalesce(x."Void", false) AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND x.d >= "rptcFiscalStart"("criStartDate") AND x.d < "criStopDate"::date + 1),
+    t AS (SELECT date_trunc('month', f."Stage2Stop") m, count(DISTINCT c."ChildID") n FROM "tblFamily" f JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+          WHERE f."Stage2Stop" >= date_trunc('month', "criStartDate") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") GROUP BY 1)
+    SELECT extract(year FROM "criStartDate")::int, extract(month FROM "criStartDate")::int, extract(day FROM "criStopDate")::int,
+           a."County", a."County", a."AgencyName",
+           (SELECT h."FENVARIOAnalyst" FROM "tblFENVARIO9500Center_Header" h WHERE h."DivisionID" = "criDivisionID" ORDER BY h."ProgramGroupID" LIMIT 1),
+           coalesce(sum("Total") FILTER (WHERE s2 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s2 AND cur), 0), 0::numeric, 0::numeric,
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND t1 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND t1 AND cur),
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT t1 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT t1 AND cur),
+           coalesce(sum("Total") FILTER (WHERE s2 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s2 AND cur), 0),
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND cur), 0::bigint, 0::bigint,
+           coalesce(sum("Total") FILTER (WHERE s3 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s3 AND cur), 0), 0::numeric, 0::numeric,
+           coalesce(sum("Total") FILTER (WHERE s3 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s3 AND cur), 0),
+           count(DISTINCT "ChildID") FILTER (WHERE s3 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s3 AND cur), ''::text,
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate")),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '1 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '2 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '3 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '4 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '5 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '6 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '7 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '8 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '9 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '10 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '11 month')
+    FROM l RIGHT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."County", a."AgencyName"
+$$;
