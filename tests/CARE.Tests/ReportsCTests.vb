@@ -314,4 +314,40 @@ Public Class ReportsCTests
         AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
         AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
     End Sub
+    ''' <summary>Sets a system option (made when missing) while a report runs, then puts it back (or removes it).</summary>
+    Private Function WithOption(name As String, value As String, run As Func(Of String)) As String
+        Dim old = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "'")
+        Sql("INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") SELECT '" & name & "', '" & value & "' WHERE NOT EXISTS (SELECT 1 FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "')")
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & value & "' WHERE ""OptionName"" = '" & name & "'")
+        Try
+            Return run()
+        Finally
+            If old Is Nothing Then Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "'") Else Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & old.ToString() & "' WHERE ""OptionName"" = '" & name & "'")
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub J156_FeeStatementAgencyLayouts()
+        ' Every layout the option FamilyFeeStatement names (1 to 23) prints our family's March statement.
+        For layout = 1 To 23
+            Dim file = WithOption("FamilyFeeStatement", layout.ToString(), Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1",
+                "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3", "StartDate", "03/01/2026", "StopDate", "03/31/2026",
+                "FamilyTerminationStatus", "1", "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
+            Assert.True(file.StartsWith("%PDF") AndAlso file.ToUpper().Contains(("Fam" & T).ToUpper()), "layout " & layout)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J152_J179_ReceiptAndHourlyCountAgencyLayouts()
+        AssertPdf(WithOption("FamilyFeeReceiptFormat", "2", Function() Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1",
+                  "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026")), "Pat Fam" & T, "99-" & T, "RECEIPT")
+        For Each layout In {"1", "2", "3"}
+            AssertPdf(WithOption("HourlyChildCountFormat", layout, Function() Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1",
+                      "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0")),
+                      "Room " & T, "Kid" & T & ", Kim", "Monday")
+        Next
+        ' The SelvaVex summary (ReportFormat 1): the classroom's children in each half hour, 1 from 8:00 to 15:30.
+        Assert.Equal("0,1,1,0", Sql("SELECT concat_ws(',', ""_730"", ""_800"", ""_1530"", ""_1600"") FROM ""srptHourlyChildCount_SelvaVex_Summary""(1, " & Prov &
+                     ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
 End Class

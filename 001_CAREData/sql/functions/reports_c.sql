@@ -282,20 +282,19 @@ LANGUAGE sql STABLE AS $$
     FROM d ORDER BY d."ChildName", d."InvoiceID"
 $$;
 
--- Each weekday of the range, each child scheduled in the classroom (SortBy: the child's name; SortBy 1 sorts by the
--- start time) with a 1 in every half-hour from 7:30 to 22:00 that the schedule's hours cover; ChildCount is the
--- day's children in the classroom, MaximumEnrollment the classroom's. AgencyOwnedCenter 1 keeps agency-owned centers.
-CREATE OR REPLACE FUNCTION "srptHourlyChildCount_Default"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
-    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
-RETURNS TABLE ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
-               "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint,
-               "FooterFlag" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer,
-               "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer,
-               "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer,
-               "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer,
-               "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer)
-LANGUAGE sql STABLE AS $$
+-- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
+-- each child scheduled then in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each half
+-- hour from 6:30 to 22:00 that its schedule covers, the classroom's count of children that day, its primary teacher,
+-- and (HasService) whether any child of the classroom is there in that half hour; SortBy 1 orders the children by
+-- start time. db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
+CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
+    "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
+    "TeacherName" text, "ChildTeacherName" text,
+    "_630" integer, "_700" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer, "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer, "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer, "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer, "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer,
+    "HasService_630" integer, "HasService_700" integer, "HasService_730" integer, "HasService_800" integer, "HasService_830" integer, "HasService_900" integer, "HasService_930" integer, "HasService_1000" integer, "HasService_1030" integer, "HasService_1100" integer, "HasService_1130" integer, "HasService_1200" integer, "HasService_1230" integer, "HasService_1300" integer, "HasService_1330" integer, "HasService_1400" integer, "HasService_1430" integer, "HasService_1500" integer, "HasService_1530" integer, "HasService_1600" integer, "HasService_1630" integer, "HasService_1700" integer, "HasService_1730" integer, "HasService_1800" integer);
+CREATE OR REPLACE FUNCTION "rptcHourlyChildCount"(div integer, prov integer, cls integer, center integer, ds timestamp, de timestamp, sortby integer)
+RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     WITH k AS (
         SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", cl."MaximumEnrollment", g::timestamp d,
                c."LastName" || ', ' || c."FirstName" "Child", min(sd."StartTime"::time) t1, max(sd."StopTime"::time) t2
@@ -305,24 +304,49 @@ LANGUAGE sql STABLE AS $$
         JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
-        CROSS JOIN generate_series(greatest("criStartDate", s."StartDate")::date, least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date, interval '1 day') g
+        CROSS JOIN generate_series(greatest(ds, s."StartDate")::date, least(de, coalesce(s."StopDate", de))::date, interval '1 day') g
         WHERE extract(isodow FROM g) < 6 AND sd."StartTime" IS NOT NULL AND sd."StopTime" IS NOT NULL
-          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
-          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")
-        GROUP BY 1, 2, 3, 4, 5, 6, 7)
-    SELECT 1, k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."MaximumEnrollment", k.d, to_char(k.d, 'FMDay'), k."Child",
-           count(*) OVER (PARTITION BY k."ClassroomID", k.d), 0,
-           (t1 <= '07:30' AND t2 > '07:30')::int, (t1 <= '08:00' AND t2 > '08:00')::int, (t1 <= '08:30' AND t2 > '08:30')::int,
-           (t1 <= '09:00' AND t2 > '09:00')::int, (t1 <= '09:30' AND t2 > '09:30')::int, (t1 <= '10:00' AND t2 > '10:00')::int,
-           (t1 <= '10:30' AND t2 > '10:30')::int, (t1 <= '11:00' AND t2 > '11:00')::int, (t1 <= '11:30' AND t2 > '11:30')::int,
-           (t1 <= '12:00' AND t2 > '12:00')::int, (t1 <= '12:30' AND t2 > '12:30')::int, (t1 <= '13:00' AND t2 > '13:00')::int,
-           (t1 <= '13:30' AND t2 > '13:30')::int, (t1 <= '14:00' AND t2 > '14:00')::int, (t1 <= '14:30' AND t2 > '14:30')::int,
-           (t1 <= '15:00' AND t2 > '15:00')::int, (t1 <= '15:30' AND t2 > '15:30')::int, (t1 <= '16:00' AND t2 > '16:00')::int,
-           (t1 <= '16:30' AND t2 > '16:30')::int, (t1 <= '17:00' AND t2 > '17:00')::int, (t1 <= '17:30' AND t2 > '17:30')::int,
-           (t1 <= '18:00' AND t2 > '18:00')::int, (t1 <= '18:30' AND t2 > '18:30')::int, (t1 <= '19:00' AND t2 > '19:00')::int,
-           (t1 <= '19:30' AND t2 > '19:30')::int, (t1 <= '20:00' AND t2 > '20:00')::int, (t1 <= '20:30' AND t2 > '20:30')::int,
-           (t1 <= '21:00' AND t2 > '21:00')::int, (t1 <= '21:30' AND t2 > '21:30')::int, (t1 <= '22:00' AND t2 > '22:00')::int
-    FROM k ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN "criSortBy" = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls) AND (center <> 1 OR pr."AgencyOwnedCenter")
+        GROUP BY 1, 2, 3, 4, 5, 6, 7),
+    h AS (SELECT (x / 100) * interval '1 hour' + (x % 100) * interval '1 minute' t, '_' || x n
+          FROM unnest(ARRAY[630, 700, 730, 800, 830, 900, 930, 1000, 1030, 1100, 1130, 1200, 1230, 1300, 1330, 1400, 1430, 1500, 1530, 1600, 1630, 1700, 1730, 1800, 1830, 1900, 1930, 2000, 2030, 2100, 2130, 2200]) x)
+    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", jsonb_build_object('TypeID', 1, 'ProviderID', k."ProviderID",
+               'ProviderName', k."ProviderName", 'ClassroomID', k."ClassroomID", 'ClassName', k."ClassName", 'MaximumEnrollment', k."MaximumEnrollment",
+               'CalendarDate', k.d, 'DayDate', to_char(k.d, 'FMDay'), 'SortBy', k."Child", 'ChildCount', count(*) OVER (PARTITION BY k."ClassroomID", k.d),
+               'FooterFlag', 0, 'TeacherName', te.n, 'ChildTeacherName', k."Child")
+           || (SELECT jsonb_object_agg(h.n, (k.t1 <= h.t::time AND k.t2 > h.t::time)::int)
+                      || jsonb_object_agg('HasService' || h.n, EXISTS (SELECT 1 FROM k k2 WHERE k2."ClassroomID" = k."ClassroomID" AND k2.d = k.d
+                                                                     AND k2.t1 <= h.t::time AND k2.t2 > h.t::time)::int) FROM h))).*
+    FROM k
+    LEFT JOIN LATERAL (SELECT t."FirstName" || ' ' || t."LastName" n FROM "tblClassroomTeacher" t WHERE t."ClassroomID" = k."ClassroomID"
+                       AND coalesce(t."StartDate", '-infinity') <= k.d AND coalesce(t."StopDate", 'infinity') >= k.d
+                       ORDER BY t."PrimaryTeacher" DESC LIMIT 1) te ON true
+    ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN sortby = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+$$;
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptHourlyChildCount_Default', 'srptHourlyChildCount_Beanstalk', 'srptHourlyChildCount_ElmeVik', 'srptHourlyChildCount_SelvaVex'] LOOP
+        -- The standard layout once returned its own table: made again with the shared row.
+        EXECUTE format('DROP FUNCTION IF EXISTS %I(integer, integer, integer, integer, timestamp, timestamp, integer)', n);
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+            "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+            RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $f$ SELECT * FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID",
+            "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") $f$', n);
+    END LOOP;
+END
+$$;
+-- The SelvaVex summary: the children of each classroom and day in each half hour.
+CREATE OR REPLACE FUNCTION "srptHourlyChildCount_SelvaVex_Summary"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
+    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", (array_agg(to_jsonb(r)))[1] || (SELECT jsonb_object_agg(key, v) FROM (
+               SELECT key, sum(value::int) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
+    FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") r
+    GROUP BY r."ProviderName", r."ClassName", r."ClassroomID", r."CalendarDate"
+    ORDER BY r."ProviderName", r."ClassName", r."CalendarDate"
 $$;
 
 -- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.
@@ -1056,7 +1080,8 @@ $$;
 -- (PriorCharges, on the first line: the lines before StartDate); each line's charge (CurrentCharges, summed by the
 -- report); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
 -- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
--- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
+-- Paperless 1 or 0 the families that take paperless statements or not, 2 all. (The line's provider and child serve
+-- the agencies' layouts below.)
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
     "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL,
     "criTransactionTypeID" integer DEFAULT 0, "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
@@ -1067,7 +1092,8 @@ RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "FamilyAddress" text, "Fam
                "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text, "ACity" text, "AState" text,
                "AZipCode" text, "AgencyCityStZip" text, "StatementStart" timestamp, "StatementStop" timestamp, "ProgramID" integer,
                "InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric,
-               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text)
+               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text,
+               "ProviderID" integer, "ChildID" integer)
 LANGUAGE sql STABLE AS $$
     WITH l AS (
         SELECT l.*, coalesce(l."InvoiceDate", l."LedgerDate") d FROM "tblARLedger" l
@@ -1096,7 +1122,8 @@ LANGUAGE sql STABLE AS $$
            l."Total" + CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
            CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
            CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, f."PaymentPlanDate",
-           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
+           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END,
+           l."ProviderID", l."ChildID"
     FROM fam f
     JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
     LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
@@ -1610,4 +1637,120 @@ LANGUAGE sql STABLE AS $$
            (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '11 month')
     FROM l RIGHT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     GROUP BY a."County", a."AgencyName"
+$$;
+
+-- The agencies' family fee statement layouts (J156, chosen by the option FamilyFeeStatement): each runs the standard
+-- statement's lines with what its layout binds besides (the line's program, provider and child; the family's
+-- children, payments, adjustments and totals; the agency's addresses for the letterhead, footer and remittance
+-- slip; the family's specialist and payment plan). One row type serves them all; db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcFamilyFeeStatementRow" CASCADE;
+CREATE TYPE "rptcFamilyFeeStatementRow" AS ("AgencyName" text, "AgencyAddress" text, "AgencyCityStZip" text, "AgencyPhone" text, "StatementStart"
+    timestamp, "InvoiceID" integer, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric, "Balance" numeric, "FamilyID"
+    integer, "PaymentPlanDate" timestamp, "ProgramName" text, "CurrentCharges" numeric, "PriorCharges" numeric, "FamilyName" text, "FamilyAddress"
+    text, "Payments" numeric, "Adjustments" numeric, "Division" text, "SpecialistName" text, "PaymentPlanText" text, "StatementStop" timestamp,
+    "FamilyCity" text, "FamilyState" text, "FamilyZip" text, "Total" numeric, "ProgramCode" text, "footer_AgencyName" text, "footer_AgencyAddress"
+    text, "footer_AgencyCity" text, "CreditBalance" numeric, "footer_AgencyState" text, "footer_AgencyZip" text, "TearOffComments" text,
+    "RemittanceInstructions" text, "RemarksSection" text, "PriorChargesAdjustments" numeric, "DetailType" integer, "PriorTotal" numeric,
+    "CurrentTotal" numeric, "StartDate" timestamp, "StopDate" timestamp, "InvoiceDate" timestamp, "ProviderName" text, "ProviderAddress" text,
+    "ProviderPhone" text, "TaxID" text, "ProviderID" integer, "AgencyWebsite" text, "AgencyCity" text, "AgencyState" text, "AgencyZip" text,
+    "ProvCity" text, "ProvState" text, "ProvZipCode" text, "ProgramID" integer, "ProviderAddress1" text, "ProviderCity" text, "ProviderState" text,
+    "ProviderZip" text, "AgencyCityStZipFormatted" text, "Comment" text, "PaymentsSum" numeric, "AdjustmentsSum" numeric, "SpecialistPhone" text,
+    "ProviderAddress2" text, "Spanish" boolean, "FamilyFeeContact" text, "Comments" text, "ACity" text, "AState" text, "AZipCode" text, "CostCenter"
+    text, "RemittanceName" text, "RemittanceAddress" text, "RemittanceCity" text, "RemittanceState" text, "RemittanceZip" text, "AccountCode" text,
+    "ChildNames" text, "TotalAmount" numeric, "TotalCurrentCharges" numeric, "TotalPriorCharges" numeric, "CALNEREL_AgencyName"
+    text, "CALNEREL_AgencyAddress" text, "CALNEREL_AgencyCityStZip" text, "CALNEREL_AgencyPhone" text, "GroupCounter" integer, "ProviderCityStZip"
+    text, "BillingChildID" integer, "AppealsContactPhone" text, "AgencyNameFooter" text, "AgencyAddressFooter" text, "AgencyCityStZipFooter" text,
+    "OverallTotal" numeric, "FeeTotal" numeric, "PaymentPlanTotal" numeric, "PrimarySpecialistName" text, "PrimarySpecialistEmail" text,
+    "PrimarySpecialistPhoneNumber" text, "PaymentPlan" numeric, "PaymentPlanHeader" text, "PaymentPlanRemainingBalance" numeric, "FeeDueDate" timestamp,
+    "PaymentPlanDueDate" timestamp, "FinalTotalDue" numeric, "FamilyFeeStatementChildrenString" text, "CALNEREL_AgencyCity" text,
+    "CALNEREL_AgencyState" text, "CALNEREL_AgencyZip" text, "Current" numeric, "FederalIDNumber" text);
+CREATE OR REPLACE FUNCTION "rptcFamilyFeeStatementRows"(fam integer, inv integer, src integer, baltype integer, agency integer, tt integer,
+    term integer, prog integer, spec integer, void integer, prov integer, limitprog boolean, ref text, div integer, s timestamp, e timestamp, paperless integer)
+RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT x.*, sum(x."Charges" - x."Credit") OVER (PARTITION BY x."FamilyID") + max(x."PriorCharges") OVER (PARTITION BY x."FamilyID") due,
+                      sum(x."CurrentCharges") OVER (PARTITION BY x."FamilyID") cursum, sum(x."Credit") OVER (PARTITION BY x."FamilyID") paysum
+               FROM "srptFamilyFeeStatement"(fam, inv, src, baltype, agency, tt, term, prog, spec, void, prov, limitprog, ref, div, s, e, paperless) x)
+    SELECT (jsonb_populate_record(NULL::"rptcFamilyFeeStatementRow", to_jsonb(x) || jsonb_build_object(
+               'ProgramName', p."ProgramName", 'ProgramCode', p."ProgramCode", 'CostCenter', p."CostCenter", 'AccountCode', p."GLNumber",
+               'Division', d."Division", 'Spanish', coalesce(f."Spanish", false), 'Payments', x."Credit", 'Adjustments', 0, 'PaymentsSum', x.paysum,
+               'AdjustmentsSum', 0, 'Total', x."Charges" - x."Credit", 'Current', x."CurrentCharges", 'DetailType', 1, 'GroupCounter', 1,
+               'PriorTotal', x."PriorCharges", 'PriorChargesAdjustments', x."PriorCharges", 'CurrentTotal', x.cursum, 'TotalCurrentCharges', x.cursum,
+               'TotalPriorCharges', max(x."PriorCharges") OVER (PARTITION BY x."FamilyID"), 'TotalAmount', x.due, 'FinalTotalDue', x.due,
+               'OverallTotal', x.due, 'FeeTotal', x.due, 'CreditBalance', CASE WHEN x.due < 0 THEN -x.due ELSE 0 END,
+               'StartDate', s, 'StopDate', e, 'FeeDueDate', e, 'BillingChildID', x."ChildID",
+               'ChildNames', kids.n, 'FamilyFeeStatementChildrenString', kids.n,
+               'ProviderName', pr."ProviderName", 'ProviderAddress', pr."Address1", 'ProviderAddress1', pr."Address1", 'ProviderAddress2', pr."Address2",
+               'ProviderCity', pr."City", 'ProviderState', pr."State", 'ProviderZip', pr."ZipCode", 'ProvCity', pr."City", 'ProvState', pr."State",
+               'ProvZipCode', pr."ZipCode", 'ProviderCityStZip', pr."City" || ', ' || pr."State" || ' ' || pr."ZipCode", 'ProviderPhone', pr."Phone",
+               'TaxID', pr."TaxID") || jsonb_build_object('AgencyCity', a."City", 'AgencyState', a."State", 'AgencyZip', a."ZipCode", 'AgencyWebsite', a."Website",
+               'AgencyCityStZipFormatted', x."AgencyCityStZip", 'FederalIDNumber', a."FederalIDNumber", 'AppealsContactPhone', a."AppealsContactPhone",
+               'FamilyFeeContact', a."Contact", 'footer_AgencyName', a."AgencyName", 'footer_AgencyAddress', a."Address1", 'footer_AgencyCity', a."City",
+               'footer_AgencyState', a."State", 'footer_AgencyZip', a."ZipCode", 'AgencyNameFooter', a."AgencyName", 'AgencyAddressFooter', a."Address1",
+               'AgencyCityStZipFooter', x."AgencyCityStZip", 'CALNEREL_AgencyName', a."AgencyName", 'CALNEREL_AgencyAddress', a."Address1",
+               'CALNEREL_AgencyCityStZip', x."AgencyCityStZip", 'CALNEREL_AgencyCity', a."City", 'CALNEREL_AgencyState', a."State",
+               'CALNEREL_AgencyZip', a."ZipCode", 'CALNEREL_AgencyPhone', a."Phone", 'RemittanceName', a."AgencyName", 'RemittanceAddress', a."Address1",
+               'RemittanceCity', a."City", 'RemittanceState', a."State", 'RemittanceZip', a."ZipCode", 'TearOffComments', '', 'RemittanceInstructions', '',
+               'RemarksSection', '', 'Comments', '', 'Comment', '', 'SpecialistPhone', sp."Phone", 'PrimarySpecialistName', x."SpecialistName",
+               'PrimarySpecialistEmail', sp."Email", 'PrimarySpecialistPhoneNumber', sp."Phone",
+               'PaymentPlan', coalesce(pp."TotalAmount", 0), 'PaymentPlanHeader', pp."Description",
+               'PaymentPlanTotal', pp."TotalAmount", 'PaymentPlanRemainingBalance', pp."TotalAmount", 'PaymentPlanDueDate', pp."EffectiveDate"))).*
+    FROM x
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = coalesce(nullif(agency, 0), (SELECT min(y."AgencyID") FROM "tblAgency" y))
+    LEFT JOIN LATERAL (SELECT string_agg(c."FirstName" || ' ' || c."LastName", ', ' ORDER BY c."BirthDate") n FROM "tblChild" c WHERE c."FamilyID" = f."FamilyID") kids ON true
+    LEFT JOIN LATERAL (SELECT sp.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    LEFT JOIN LATERAL (SELECT q.* FROM "tblFamilyPaymentPlanQueue" q WHERE q."FamilyID" = f."FamilyID" AND NOT coalesce(q."Void", false)
+                       ORDER BY q."EffectiveDate" DESC LIMIT 1) pp ON true
+$$;
+
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptFamilyFeeStatement_Beanstalk', 'srptFamilyFeeStatement_CFCS', 'srptFamilyFeeStatement_DorreRix',
+        'srptFamilyFeeStatement_DradeRen', 'srptFamilyFeeStatement_FENRONOR', 'srptFamilyFeeStatement_GARLAVIO', 'srptFamilyFeeStatement_GARNEVIA',
+        'srptFamilyFeeStatement_LordavelCounty', 'srptFamilyFeeStatement_MimeNo', 'srptFamilyFeeStatement_OBTETRA', 'srptFamilyFeeStatement_Placer',
+        'srptFamilyFeeStatement_RCSD', 'srptFamilyFeeStatement_RenroRio', 'srptFamilyFeeStatement_SELVITOR', 'srptFamilyFeeStatement_SelvaVex',
+        'srptFamilyFeeStatement_TALREVAN', 'srptFamilyFeeStatement_TaldaNix', 'srptFamilyFeeStatement_ValnoTia_RenroRio',
+        'srptFamilyFeeStatement_VelvoraCounty', 'srptFamilyFeeStatement_ZenvoTra'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+            "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT 0,
+            "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL, "criVoid" integer DEFAULT 0,
+            "criProviderID" integer DEFAULT NULL, "criLimitToProgram" boolean DEFAULT false, "criReferenceNum" text DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+            "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaperless" integer DEFAULT 2%s)
+            RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFamilyFeeStatementRows"("criFamilyID", "criInvoiceID", "criDataSource", "criBalanceType", "criAgencyID", "criTransactionTypeID",
+                "criFamilyTerminatedStatus", "criProgramID", "criSpecialistID", "criVoid", "criProviderID", "criLimitToProgram", "criReferenceNum",
+                "criDivisionID", "criStartDate", "criStopDate", "criPaperless") $f$',
+            n, CASE n WHEN 'srptFamilyFeeStatement_ZenvoTra' THEN ', "criPreviousStatementDate" timestamp DEFAULT NULL'
+                      WHEN 'srptFamilyFeeStatement_GARLAVIO' THEN ', "criLimitFamFeeTransactions" boolean DEFAULT false, "criLimitStartDate" timestamp DEFAULT NULL, '
+                                                                 || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END);
+    END LOOP;
+END
+$$;
+
+-- The agency's logo for the statement layouts that print it (the first agency's image).
+CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement_AgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
+    SELECT i."Image" FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
+$$;
+
+-- The receipt in the FENRONOR layout (J152, option FamilyFeeReceiptFormat 2): the standard receipt's rows with the
+-- provider the payment was for (the entered receipt's, else the posted ledger line's) and its tax ID.
+CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt_FENRONOR"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("TransactionDate" timestamp, "CashReceiptID" integer, "AppliedAmount" numeric, "FamilyAddress" text, "AgencyName" text,
+    "AgencyAddress" text, "AgencyPhone" text, "FamilyID" integer, "ReferenceNo" text, "TransactionAmount" numeric, "UserName" text,
+    "InvoiceInfo" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZip" text, "ProviderID" integer, "TaxID" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r.*, pv."ProviderID", pv."TaxID"
+    FROM "srptFamilyFeePaymentReceipt"("criFamilyID", "criReceiptID", "criDivisionID", "criTransactionStartDate", "criTransactionStopDate",
+                                       "criReferenceNo", "criUserID") r
+    LEFT JOIN "tblCashReceiptResult" cr ON cr."CashReceiptID" = r."CashReceiptID" AND cr."FamilyID" = r."FamilyID"
+    LEFT JOIN "tblARLedger" l ON cr."CashReceiptID" IS NULL AND l."LedgerID" = r."CashReceiptID"
+    LEFT JOIN "tblProvider" pv ON pv."ProviderID" = coalesce(cr."ProviderID", l."ProviderID")
 $$;
