@@ -445,6 +445,11 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');
 
+-- reports-d: the security object of the report preview (PreviewReportController checks the report's view right).
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'PreviewReport', 'Preview Report', 2, 'PreviewReport'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'PreviewReport');
+
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
 

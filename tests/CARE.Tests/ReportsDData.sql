@@ -1,7 +1,7 @@
 -- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and two non-operational days of the provider, its GAIN number, license, maximum (4) and e-mail, an RMR alert,
 -- a direct deposit notification of two lines, the family's case number, a pending application (status PD__T__)
--- received 2026-01-05 and completed 2026-01-25, the child's GEARS ID, physician and two polio doses, a food program
+-- received 2026-01-05 and completed 2026-01-25, the child's status (Enrolled __T__), GEARS ID, physician and two polio doses, a food program
 -- eligibility (a food program household of 8 under 50,000), the income record's wages of 2400 in two calculation lines (1,500 and 900),
 -- the payment's export date, a second payment (voucher 7002: 550 for 5 units at 100, 10% over) for March, a family
 -- fee of 50 for March, a queued payment for March (control number Q__T__), the primary parent's employer
@@ -32,6 +32,10 @@ BEGIN
     UPDATE "tblFamily" SET "CaseNumber" = 'CASE__T__', "PrimarySSN" = '111-22-3333' WHERE "FamilyID" = fam;
     INSERT INTO "tlkpStatus" ("Status", "StatusCode", "RedFlag", "StatusInactive") VALUES ('Pending __T__', 'PD__T__', false, false) RETURNING "StatusID" INTO id;
     INSERT INTO "tlnkFamilyStatus" ("FamilyID", "StatusID", "StatusStartDate", "StatusStopDate") VALUES (fam, id, '2026-01-05', '2026-01-25');
+    INSERT INTO "tlkpChildStatus" ("ChildStatus", "ChildStatusCode", "ChildStatusRedFlag", "ChildStatusInactive") VALUES ('Enrolled __T__', 'E', false, false)
+    RETURNING "ChildStatusID" INTO id;
+    INSERT INTO "tlnkChildStatus" ("ChildStatusID", "ChildID", "StatusID", "StatusStartDate")
+    VALUES ((SELECT coalesce(max("ChildStatusID"), 0) + 1 FROM "tlnkChildStatus"), kid, id, '2026-01-01');
     UPDATE "tblChild" SET "GEARSClientID" = 'CID__T__', "PhysicianName" = 'Dr __T__' WHERE "ChildID" = kid;
     INSERT INTO "tlkpImmunization" ("ImmunizationCode", "Immunization") VALUES ('POLIO', 'Polio __T__') RETURNING "ImmunizationID" INTO id;
     INSERT INTO "tlnkChildImmunization" ("ChildID", "ImmunizationID", "ImmunizationDate") VALUES (kid, id, '2022-05-01'), (kid, id, '2022-07-01');

@@ -65,10 +65,11 @@ Public Class ReportsDTests
     <InlineData("/Reports/ImmunizationRecordReport/DisplayReport_CenterBased", "ProviderID={P}&StartDate=03/01/2026&StopDate=03/31/2026", "Kid{T}, Kim|3/1/2022|4|2")>
     <InlineData("/Reports/NonSubsidizedEnrollmentReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/01/2026", "Pat Fam{T}|Kim Kid{T}|Provider {T}|50.0000|Care {T}")>
     <InlineData("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch", "Kid{T}|Free {T}|X|A|27")>
+    <InlineData("/Reports/MealCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026", "Kid{T}, Kim|Enrolled|Room {T}|February 2,2026 - February 6,2026|February 9,2026 - February 13,2026")>
     <InlineData("/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026", "Pat Fam{T}|Kim Kid{T}|8.0000|[X]  Working|2400.0000|Acme {T}|9:00:00 AM|5:00:00 PM|Provider {T}|50.0000")>
     <InlineData("/Reports/MELRATIA9600Report/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "CASE{T}|Pat Fam{T}|$2,400.00|Acme {T}|8.0000|Provider {T}")>
     <InlineData("/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "Pat Fam{T}|Acme {T}|8.0000|Provider {T}")>
-    Public Sub J181_J184_J185_J186_J188_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    Public Sub J181_J184_J185_J186_J187_J188_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 
@@ -105,6 +106,18 @@ Public Class ReportsDTests
         AssertPdf(file, "7002|550.0000|500.00|10.00")
         Assert.DoesNotContain("(7001)", file)
         Assert.DoesNotContain("(7002)", Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=20&ProgramID={G}"))
+    End Sub
+
+    <Fact>
+    Public Sub J202_BudgetProjection_ProjectedFromTheScheduleBesideThePayments()
+        ' Mondays at 50 a day: January to June 2026 projected (4, 4, 5, 4, 4, 5 Mondays); paid 1234.56 for February and 550 for
+        ' March, 300 queued for March: revised, the payments and queue and the projection of the other months.
+        Dim criteria = "StartDate=07/01/2025&StopDate=06/30/2026&DivisionID=0&FamilyID=0&ChildID=0&ProgramID={G}&ProgramGroupID=0&ScheduleID=0" &
+                       "&ProviderID={P}&SpecialistID=0"
+        Assert.Contains("""success"":0", Report("/Reports/ProjectionReport/ProcessProjection", criteria))
+        Assert.Contains("""currentRecord""", Site.GetPage("/Reports/ProjectionReport/ProjectionStatus_CheckStatus"))
+        AssertPdf(Report("/Reports/ProjectionReport/DisplayReport", criteria), "Program {T}|Kid{T}, Kim|1234.5600|250.0000|1300.0000|1784.5600")
+        Assert.Contains(",1300.0000,0,0,0,0,0,0,0,0,300.0000,0,0,0,2934.5600,1", Report("/Reports/ProjectionReport/ExportReport", criteria & "&isExcelExport=1"))
     End Sub
 
     <Fact>
@@ -150,7 +163,22 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J188_SavedApplicationSignedAndFiledInTheFamilyDocuments()
+        Dim criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
+        Dim id = Report("/Reports/MELRATIA9600Report/Save9600Report", criteria)
+        AssertPdf(Report("/Reports/MELRATIA9600Report/DisplayReport", criteria & "&ReportID=" & id), "CASE{T}|" & Date.Today.ToString("M/d/yyyy"))
+        Assert.Contains("name=""Signature""", Site.GetPage("/Reports/MELRATIA9600Report/SignatureCriteriaForm"))
+        Dim png = "data:image/png;base64,iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR4nGNgAAAAAgABSK+kcQAAAABJRU5ErkJggg=="
+        Assert.Contains("Success", Site.Post("/Reports/MELRATIA9600Report/SaveSignature", "Signature", png))
+        Assert.Equal(png, Sql("SELECT ""Image"" FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = " & id))
+        Report("/Reports/MELRATIA9600Report/SaveToDocument", criteria & "&ReportID=" & id)
+        Assert.Equal("%PDF", Sql("SELECT convert_from(substr(""DocumentData"", 1, 4), 'UTF8') FROM ""tblFamilyDocument"" WHERE ""FamilyID"" = " & Fam &
+                                 " AND ""DocumentDescription"" = 'Signed 9600 Report 03/02/2026'"))
+    End Sub
+
+    <Fact>
     Public Sub J200_PreviewAReportClassByName()
+        Assert.Contains("name=""ReportName""", Site.GetPage("/Reports/PreviewReport"))
         AssertPdf(Report("/Reports/PreviewReport/DisplayReport", "ReportName=AttendanceSheetReport_Calendar"), "ENROLLMENT/ATTENDANCE AGREEMENT")
         Assert.Contains("NoSuchReport not found!", Report("/Reports/PreviewReport/DisplayReport", "ReportName=NoSuchReport"))
     End Sub

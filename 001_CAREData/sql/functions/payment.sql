@@ -51,6 +51,7 @@ $$;
 -- days for a monthly one. The care time follows the hours a day (tlkpCareTime); the rate is the detail's full or
 -- part time rate, capped at the RMR (RMRCapped). The family's co-payment for the care time is taken off each unit.
 -- Options 3 to 5 (family fees) are the family fee part's (spCalc_FamilyFee).
+-- Option 2 (the budget projection) is the projection report's (spCalc_Projection).
 CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
     "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
     "criScheduleID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
@@ -65,6 +66,10 @@ BEGIN
     IF "criOption" IN (3, 4, 5) THEN
         RETURN "spCalc_FamilyFee"("criOption", "criFamilyID", "criChildID", "criDivisionID", "criProgramID", "criProgramGroupID",
             "criSpecialistID", "criProviderID", "criStartDate", "criStopDate", "criUserID", "criPreviouslyBilled");
+    END IF;
+    IF "criOption" = 2 THEN
+        RETURN "spCalc_Projection"("criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criStartDate", "criStopDate",
+            "criUserID", "criDivisionID", "criSpecialistID", "criProgramGroupID");
     END IF;
     IF coalesce("criOption", 1) <> 1 THEN RETURN 0; END IF;
     DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = "criUserID"

@@ -84,21 +84,30 @@ $$;
 CREATE OR REPLACE FUNCTION "srptMealCount"("criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 1,
     "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("ProviderID" integer, "ClassroomID" integer, "ProviderName" text, "ClassName" text, "ChildName" text, "ReferralCount" bigint)
+RETURNS TABLE ("ProviderID" integer, "ClassroomID" integer, "ProviderName" text, "ClassName" text, "ChildName" text, "ChildID" integer,
+               "WeekStart" timestamp, "WeekStop" timestamp, "ChildStatus" text, "Image" bytea, "ReferralCount" bigint)
 LANGUAGE sql STABLE AS $$
-    SELECT x.*, count(*) OVER (PARTITION BY x."ProviderID", x."ClassroomID") FROM (
-        SELECT DISTINCT p."ProviderID", cl."ClassroomID", p."ProviderName", cl."ClassName", c."LastName" || ', ' || c."FirstName"
+    -- Each child scheduled in a classroom, once a week (Monday to Friday) of the dates that the schedule overlaps, with
+    -- the child's status of that week and the agency's logo (meal count sheets); the daily sheet counts the classroom's children of the week.
+    SELECT x.*, (SELECT st."ChildStatus" FROM "tlnkChildStatus" cs JOIN "tlkpChildStatus" st ON st."ChildStatusID" = cs."StatusID"
+                 WHERE cs."ChildID" = x."ChildID" AND coalesce(cs."StatusStartDate", x.ws) <= x.ws + interval '4 days' ORDER BY cs."StatusStartDate" DESC LIMIT 1),
+           (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
+           count(*) OVER (PARTITION BY x."ProviderID", x."ClassroomID", x.ws) FROM (
+        SELECT DISTINCT p."ProviderID", cl."ClassroomID", p."ProviderName", cl."ClassName", c."LastName" || ', ' || c."FirstName", c."ChildID",
+               w ws, w + interval '4 days'
         FROM "tblSchedule" s
         JOIN "tblChild" c ON c."ChildID" = s."ChildID"
         JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        CROSS JOIN generate_series(date_trunc('week', coalesce("criStartDate", "criStopDate", now())), coalesce("criStopDate", "criStartDate", now()), interval '1 week') w
         WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
           AND (coalesce("criAgencyOwnedCenter", 0) <> 1 OR p."AgencyOwnedCenter")
           AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
           AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
-          AND s."StartDate" <= coalesce("criStopDate", s."StartDate") AND coalesce(s."StopDate", "criStartDate") >= coalesce("criStartDate", s."StopDate")) x
-    ORDER BY 3, 4, 5
+          AND s."StartDate" <= coalesce("criStopDate", s."StartDate") AND coalesce(s."StopDate", "criStartDate") >= coalesce("criStartDate", s."StopDate")
+          AND s."StartDate" < w + interval '5 days' AND coalesce(s."StopDate", w) >= w) x
+    ORDER BY 3, 1, 7, 4, 5
 $$;
 
 -- Families (FamilyTermStatus / TerminationStatus): 0 active, 1 terminated as of the effective date, 2 both.

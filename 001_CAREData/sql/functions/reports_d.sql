@@ -1571,3 +1571,301 @@ RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "M
                "Thursday" boolean, "Friday" boolean, "Saturday" boolean) LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
 $$;
+
+-- Saves a family's 9600 application with its criteria (for signing and printing again by its report ID): the new ID.
+CREATE OR REPLACE FUNCTION "sinsMELRATIA9600Report"("criFamilyID" integer, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" smallint DEFAULT NULL, "criPrintAddress" smallint DEFAULT NULL, "criSectionVIIEligibilityStatus" smallint DEFAULT NULL,
+    "criExcludePrivateScheduleHours" boolean DEFAULT false, "criEntryUserID" integer DEFAULT NULL)
+RETURNS TABLE ("9600ReportID" integer) LANGUAGE sql AS $$
+    INSERT INTO "tbl9600Report" ("FamilyID", "EffectiveDate", "ApplicationType", "PrintAddress", "SectionVIIEligibilityStatus", "EntryUserID",
+                                 "EntryDate", "ExcludePrivateScheduleHours")
+    VALUES ("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criEntryUserID",
+            now(), "criExcludePrivateScheduleHours")
+    RETURNING "9600ReportID"
+$$;
+
+-- spCalc option 2, the budget projection: the provider payment calculation (option 1) from the schedules (not the
+-- attendance) over the dates, of the schedule lines included in projections, kept in tblProjectionResult in place of
+-- the earlier projection of the same family, child, program, schedule and provider; the lines projected. The
+-- calculation runs under the negative of the user's ID, so that the user's own payment calculation stays as it was.
+CREATE OR REPLACE FUNCTION "spCalc_Projection"(fam integer, kid integer, prog integer, sch integer, prov integer, d1 timestamp, d2 timestamp,
+    usr integer, div integer, spec integer, grp integer)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    DELETE FROM "tblProjectionResult" r WHERE (coalesce(fam, 0) = 0 OR r."FamilyID" = fam) AND (coalesce(kid, 0) = 0 OR r."ChildID" = kid)
+        AND (coalesce(prog, 0) = 0 OR r."ProgramID" = prog) AND (coalesce(sch, 0) = 0 OR r."ScheduleID" = sch) AND (coalesce(prov, 0) = 0 OR r."ProviderID" = prov);
+    PERFORM "spCalc"("criOption" => 1, "criFamilyID" => fam, "criChildID" => kid, "criProgramID" => prog, "criScheduleID" => sch,
+        "criProviderID" => prov, "criStartDate" => d1, "criStopDate" => d2, "criUserID" => -usr, "criDivisionID" => div, "criUseAttendance" => false);
+    WITH moved AS (DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = -usr RETURNING r.*)
+    INSERT INTO "tblProjectionResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate",
+        "StopDate", "Rate", "Units", "Total")
+    SELECT usr, m."FamilyID", m."ChildID", m."ProgramID", m."ScheduleID", m."ScheduleDetailID", m."ProviderID", m."StartDate", m."StopDate",
+           m."Rate", m."Units", m."Total"
+    FROM moved m JOIN "tblSchedule" s ON s."ScheduleID" = m."ScheduleID"
+    WHERE s."IncludeInProjection" AND "rptbScheduleInProgram"(s."ScheduleID", 0, grp)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = m."FamilyID" AND x."SpecialistID" = spec));
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The projection's progress: the schedules included in projections, those projected, the last one projected and
+-- its months. spCalc runs to its end within the request that started it, so it reads as done.
+CREATE OR REPLACE FUNCTION "Projection_CheckStatus"()
+RETURNS TABLE ("TotalRecordCount" integer, "CurrentRecord" integer, "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp,
+               "CurrentDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT count(*) FROM "tblSchedule" s WHERE s."IncludeInProjection")::int, (SELECT count(DISTINCT r."ScheduleID") FROM "tblProjectionResult" r)::int,
+           l."ScheduleID", l.s, l.e, now()::timestamp
+    FROM (SELECT 1) x
+    LEFT JOIN LATERAL (SELECT r."ScheduleID", min(r."StartDate") s, max(r."StopDate") e FROM "tblProjectionResult" r
+                       GROUP BY r."ScheduleID" ORDER BY max(r."ResultID") DESC LIMIT 1) l ON true
+$$;
+
+-- Cancelling a projection: none is left running (see above); the rows cancelled (none).
+CREATE OR REPLACE FUNCTION "sfrmProjectionCancel"("criCancelled" integer DEFAULT 1)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT 0
+$$;
+
+-- The budget projection of the fiscal year (July to June) of the start date, a row a program, family and child: each
+-- month's payments (the ledger's, by the month of service, within the dates), the projection (spCalc option 2's
+-- results within the dates; Err marks a month that a schedule line was projected without a rate), the payments waiting
+-- in the queue for the pending dates, and the revised annual projection: what is paid or waiting, and the projection
+-- of the months that have neither.
+CREATE OR REPLACE FUNCTION "srptProjection"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criScheduleID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criPendingStartDate" timestamp DEFAULT NULL,
+    "criPendingStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text,
+               "JulActual" numeric, "AugActual" numeric, "SepActual" numeric, "OctActual" numeric, "NovActual" numeric, "DecActual" numeric, "JanActual" numeric, "FebActual" numeric, "MarActual" numeric, "AprActual" numeric, "MayActual" numeric, "JunActual" numeric, "TotalActual" numeric,
+               "JulErr" text, "AugErr" text, "SepErr" text, "OctErr" text, "NovErr" text, "DecErr" text, "JanErr" text, "FebErr" text, "MarErr" text, "AprErr" text, "MayErr" text, "JunErr" text,
+               "JulProj" numeric, "AugProj" numeric, "SepProj" numeric, "OctProj" numeric, "NovProj" numeric, "DecProj" numeric, "JanProj" numeric, "FebProj" numeric, "MarProj" numeric, "AprProj" numeric, "MayProj" numeric, "JunProj" numeric, "TotalProj" numeric,
+               "JulPending" numeric, "AugPending" numeric, "SepPending" numeric, "OctPending" numeric, "NovPending" numeric, "DecPending" numeric, "JanPending" numeric, "FebPending" numeric, "MarPending" numeric, "AprPending" numeric, "MayPending" numeric, "JunPending" numeric, "RevisedAnnualProjection" numeric, "OverallProgramCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date(extract(year FROM d)::int - (extract(month FROM d) < 7)::int, 7, 1) fs FROM (SELECT coalesce("criStartDate", now()) d) x),
+    amt AS (
+        SELECT 'A' k, l."ProgramID", l."FamilyID", l."ChildID", l."ScheduleID", l."ProviderID", l."StartDate", l."Total" t FROM "tblAPLedger" l
+        WHERE NOT l."Void" AND l."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+        UNION ALL
+        SELECT CASE WHEN r."Rate" = 0 THEN 'E' ELSE 'P' END, r."ProgramID", r."FamilyID", r."ChildID", r."ScheduleID", r."ProviderID", r."StartDate", r."Total"
+        FROM "tblProjectionResult" r WHERE r."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+        UNION ALL
+        SELECT 'Q', q."ProgramID", q."FamilyID", q."ChildID", q."ScheduleID", q."ProviderID", q."StartDate", q."Total" FROM "tblProviderPaymentQueue" q
+        WHERE q."StartDate" BETWEEN coalesce("criPendingStartDate", '-infinity') AND coalesce("criPendingStopDate", 'infinity')),
+    m AS (
+        SELECT a.k, a."ProgramID", a."FamilyID", a."ChildID", a.t, (extract(year FROM a."StartDate") * 12 + extract(month FROM a."StartDate")
+               - extract(year FROM fy.fs) * 12 - 6)::int i
+        FROM amt a CROSS JOIN fy JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR a."FamilyID" = "criFamilyID")
+          AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = a."ProgramID"
+                                                              AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criScheduleID", 0) = 0 OR a."ScheduleID" = "criScheduleID") AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = a."FamilyID"
+                                                            AND x."SpecialistID" = "criSpecialistID"))),
+    g AS (
+        SELECT c."ProgramID", c."FamilyID", c."ChildID", kk.k, n.i, coalesce(sum(m.t) FILTER (WHERE m.k = kk.k AND m.i = n.i), 0) v
+        FROM (SELECT DISTINCT m."ProgramID", m."FamilyID", m."ChildID" FROM m WHERE m.i BETWEEN 1 AND 12) c
+        CROSS JOIN unnest('{A,E,P,Q}'::text[]) kk(k) CROSS JOIN generate_series(1, 12) n(i)
+        LEFT JOIN m ON m."ProgramID" = c."ProgramID" AND m."FamilyID" = c."FamilyID" AND m."ChildID" = c."ChildID"
+        GROUP BY 1, 2, 3, 4, 5),
+    r AS (
+        SELECT g."ProgramID", g."FamilyID", g."ChildID", array_agg(v ORDER BY i) FILTER (WHERE k = 'A') a, array_agg(v ORDER BY i) FILTER (WHERE k = 'E') e,
+               array_agg(v ORDER BY i) FILTER (WHERE k = 'P') p, array_agg(v ORDER BY i) FILTER (WHERE k = 'Q') q
+        FROM g GROUP BY 1, 2, 3)
+    SELECT r."ProgramID", pg."ProgramName", r."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", r."ChildID",
+           c."LastName" || ', ' || c."FirstName",
+           a[1], a[2], a[3], a[4], a[5], a[6], a[7], a[8], a[9], a[10], a[11], a[12], (SELECT sum(x) FROM unnest(a) x),
+           CASE WHEN e[1] <> 0 THEN '*' END, CASE WHEN e[2] <> 0 THEN '*' END, CASE WHEN e[3] <> 0 THEN '*' END, CASE WHEN e[4] <>
+           0 THEN '*' END, CASE WHEN e[5] <> 0 THEN '*' END, CASE WHEN e[6] <> 0 THEN '*' END, CASE WHEN e[7] <> 0 THEN '*' END,
+           CASE WHEN e[8] <> 0 THEN '*' END, CASE WHEN e[9] <> 0 THEN '*' END, CASE WHEN e[10] <> 0 THEN '*' END, CASE WHEN e[11]
+           <> 0 THEN '*' END, CASE WHEN e[12] <> 0 THEN '*' END,
+           p[1], p[2], p[3], p[4], p[5], p[6], p[7], p[8], p[9], p[10], p[11], p[12], (SELECT sum(x) FROM unnest(p) x),
+           q[1], q[2], q[3], q[4], q[5], q[6], q[7], q[8], q[9], q[10], q[11], q[12],
+           (SELECT sum(CASE WHEN a[i] <> 0 OR q[i] <> 0 THEN a[i] + q[i] ELSE p[i] END) FROM generate_series(1, 12) i),
+           (SELECT count(DISTINCT x."ProgramID") FROM r x)
+    FROM r JOIN "tblProgram" pg ON pg."ProgramID" = r."ProgramID" JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" JOIN "tblChild" c ON c."ChildID" = r."ChildID"
+    ORDER BY 2, 1, 4, 3, 6, 5
+$$;
+
+-- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
+-- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
+-- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
+CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision)
+RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
+               "BirthDate" timestamp, "FamilyID" integer, "FamilyName" text, "FamilyFirstName" text, "FamilyLastName" text,
+               "SecondaryFamilyName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "StopDate" timestamp, "EffectiveDate" timestamp,
+               "CreationDate" timestamp, "Notes" text, "Memo" text, "ProgramName" text, "ProgramCode" text, "SpecialistName" text,
+               "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text,
+               "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT t."CertificateID", cs."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."FirstName", c."LastName", c."BirthDate",
+           f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryLastName",
+           nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''), f."SecondaryFirstName", f."SecondaryLastName",
+           p."ProviderID", p."ProviderName", ty."ProviderType", p."Address1", p."Address2", p."City", p."State", p."ZipCode",
+           cs."StartDate", cs."StopDate", t."EffectiveDate", t."CreationDate", t."Notes", cs."Memo", g."ProgramName", g."ProgramCode",
+           sp."FirstName" || ' ' || sp."LastName", (SELECT x."Phone" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = sp."SpecialistID"),
+           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State", a."ZipCode", a."Phone", a."FaxNumber",
+           (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
+           cs."WeeklyHoursRegular", cs."WeeklyHoursVacation", coalesce(t."Spanish", false)
+    FROM "tcertCertificate" t
+    JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID"
+    JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = cs."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT pr.* FROM "tblScheduleDetail" d JOIN "tblProgram" pr ON pr."ProgramID" = d."ProgramID"
+                       WHERE d."ScheduleID" = cs."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) g ON true
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE t."CertificateID" = cert
+    ORDER BY p."ProviderName", c."LastName", c."FirstName", cs."ScheduleID"
+$$;
+
+-- A schedule's lines by weekday (DayID 1 Sunday to 7 Saturday: its days, else Monday to Friday, or Saturday and
+-- Sunday for a weekend line), regular or vacation (payment type 02), numbered in each; fixed fee lines are not days.
+CREATE OR REPLACE FUNCTION "rptdScheduleDays"(sch integer)
+RETURNS TABLE ("Vacation" boolean, "DayID" integer, "WeekDay" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric,
+               "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "Variable" boolean, "ScheduleDetailID" integer, "N" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT x.*, row_number() OVER (PARTITION BY x.vac ORDER BY x.g, x."StartTime") AS n FROM (
+        SELECT coalesce(pt."PaymentTypeCode" = '02', false) vac, g, to_char(date '2023-01-01' + g - 1, 'FMDay') wd, d."StartTime", d."StopTime",
+               d."Hours", rt."RateType", d."FullTimeRate", d."PartTimeRate", d."Variable", d."ScheduleDetailID"
+        FROM "tblScheduleDetail" d
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+        CROSS JOIN generate_series(1, 7) g
+        WHERE d."ScheduleID" = sch AND NOT d."FixedFee"
+          AND CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID")
+                   THEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID" AND dd."DayID" = g)
+                   ELSE (g IN (1, 7)) = d."Weekend" END) x
+$$;
+
+-- The notices' footers and headings: the location, phone, address (and website, fax) of agencies 1, 2, 5 and 6, and
+-- the first agency's logo file, name, phone and address.
+CREATE OR REPLACE FUNCTION "rptdAgencyFooters"()
+RETURNS TABLE ("FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text,
+               "FooterAgency6_Telephone" text, "FooterAgency6_Address" text, "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text,
+               "PlacerAgencyPhone" text, "PlacerAgencyAddress" text)
+LANGUAGE sql STABLE AS $$
+    WITH a AS (SELECT x.*, concat_ws(', ', x."Address1", x."City", x."State" || ' ' || x."ZipCode") addr FROM "tblAgency" x)
+    SELECT a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone", a2.addr, concat_ws(' / ', a2."Phone", a2."FaxNumber"),
+           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr, f."LogoFile", f."LogoFile", f."AgencyName", f."Phone", f.addr
+    FROM (SELECT 1) x
+    LEFT JOIN a a1 ON a1."AgencyID" = 1 LEFT JOIN a a2 ON a2."AgencyID" = 2 LEFT JOIN a a5 ON a5."AgencyID" = 5 LEFT JOIN a a6 ON a6."AgencyID" = 6
+    LEFT JOIN LATERAL (SELECT * FROM a ORDER BY a."AgencyID" LIMIT 1) f ON true
+$$;
+
+-- The provider's notice of action for a certificate: each schedule's regular and vacation days side by side (a row a
+-- day, times and the first line's rate type and rates), its fees (tblScheduleFee) on the same rows and their total.
+CREATE OR REPLACE FUNCTION "srptProviderNOA"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "ProviderName" text,
+               "FamilyName" text, "SecondaryFamilyName" text, "ProviderID" integer, "FamilyID" integer, "ChildID" integer, "ProviderType" text,
+               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
+               "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "PlacerNOANotes" text,
+               "SpecialistName" text, "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text,
+               "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea,
+               "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "RegRateType" text, "RegFullTimeRate" numeric, "RegPartTimeRate" numeric,
+               "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "RegularWeekDay" text, "RegularStartTime" timestamp,
+               "RegularStopTime" timestamp, "Day of Week" text, "StarTime" timestamp, "VacationWeekDay" text, "VacationStartTime" timestamp,
+               "VacationStopTime" timestamp, "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text,
+               "FeeTotal" numeric, "NoFixedFees" boolean, "FooterAgency1_Location" text, "FooterAgency1_Telephone" text,
+               "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text, "FooterAgency2_Telephone" text,
+               "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text, "FooterAgency5_Telephone" text,
+               "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text,
+               "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text, "PlacerAgencyAddress" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n."CertificateID", n."ChildName", n."StartDate", n."StopDate", n."ScheduleID", n."ProviderName", n."FamilyName", n."SecondaryFamilyName",
+           n."ProviderID", n."FamilyID", n."ChildID", n."ProviderType", n."ProviderAddress1", n."ProviderAddress2", n."ProviderCity", n."ProviderState",
+           n."ProviderZipCode", n."ProgramName", n."EffectiveDate", n."CreationDate", n."Notes", n."Notes", n."SpecialistName", n."SpecialistName",
+           n."SpecialistPhone", n."AgencyName", n."AgencyStreetAddress", n."AgencyCityState", n."AgencyZipCode", n."AgencyPhone", n."AgencyFaxNumber",
+           n."Image", n."RegWeeklyHours", n."VacWeeklyHours", r1."RateType", r1."FullTimeRate", r1."PartTimeRate", v1."RateType", v1."FullTimeRate",
+           v1."PartTimeRate", r."WeekDay", r."StartTime", r."StopTime", r."WeekDay", r."StartTime", v."WeekDay", v."StartTime", v."StopTime",
+           fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType", tot.total, tot.k = 0, ft.*
+    FROM "rptdNOA"("criCertificateID") n
+    CROSS JOIN "rptdAgencyFooters"() ft
+    CROSS JOIN LATERAL (SELECT sum(x."FeeAmount") total, count(*) k FROM "tblScheduleFee" x WHERE x."ScheduleID" = n."ScheduleID") tot
+    CROSS JOIN LATERAL generate_series(1, greatest(1, tot.k, (SELECT max(d."N") FROM "rptdScheduleDays"(n."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r1 ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v1 ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    LEFT JOIN LATERAL (SELECT x."FeeDescription", x."FeeDate", x."FeeAmount", t."FixedFeeType" FROM "tblScheduleFee" x
+                       LEFT JOIN "tlkpFixedFeeType" t ON t."FixedFeeTypeID" = x."FixedFeeTypeID"
+                       WHERE x."ScheduleID" = n."ScheduleID" ORDER BY x."FeeDate", x."ScheduleFeeID" OFFSET i - 1 LIMIT 1) fe ON true
+    ORDER BY n."ProviderName", n."ChildName", n."ScheduleID", i
+$$;
+
+-- The provider's notice of termination for a certificate: a row a schedule (child) ended.
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_CARENET"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "FamilyID" integer, "FamilyFirstName" text,
+               "FamilyLastName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer, "ProviderName" text,
+               "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text,
+               "SpecialistName" text, "ContractingTech" text, "AgencyName" text, "AgencyAddress" text, "AgencyCity" text, "AgencyState" text,
+               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "FooterAgency1_Location" text,
+               "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text,
+               "FooterAgency2_Telephone" text, "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text,
+               "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text,
+               "FooterAgency6_Address" text, "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text,
+               "PlacerAgencyAddress" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n."CertificateID", n."ChildID", n."ChildFirstName", n."ChildLastName", n."FamilyID", n."FamilyFirstName", n."FamilyLastName",
+           n."SecondaryFamilyFirstName", n."SecondaryFamilyLastName", n."ProviderID", n."ProviderName", n."ProviderType", n."ProviderAddress1",
+           n."ProviderAddress2", n."ProviderCity", n."ProviderState", n."ProviderZipCode", n."ProgramName", n."EffectiveDate", n."CreationDate",
+           n."Notes", n."SpecialistName", n."SpecialistName", n."AgencyName", a."Address1", a."City", a."State", a."ZipCode", n."AgencyPhone",
+           n."AgencyFaxNumber", n."Image", ft.*
+    FROM "rptdNOA"("criCertificateID") n
+    CROSS JOIN "rptdAgencyFooters"() ft
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY n."ProviderName", n."ChildLastName", n."ChildFirstName"
+$$;
+
+-- The provider's request for documentation of a certificate: a row a required document (tlnkProviderNOARequiredDocument)
+-- for each of its schedules.
+CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderRequiredDocument" text, "EffectiveDate" timestamp, "ScheduleID" integer, "ProviderName" text, "ProviderID" integer,
+               "FamilyID" integer, "ChildID" integer, "ProviderType" text, "SpecialistName" text, "Notes" text, "ChildName" text, "FamilyName" text,
+               "AgencyName" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocument", n."EffectiveDate", n."ScheduleID", n."ProviderName", n."ProviderID", n."FamilyID", n."ChildID", n."ProviderType",
+           n."SpecialistName", n."Notes", n."ChildName", n."FamilyName", n."AgencyName", n."ProviderAddress1", n."ProviderAddress2", n."ProviderCity",
+           n."ProviderState", n."ProviderZipCode", n."AgencyStreetAddress", n."AgencyCityState", n."AgencyZipCode", n."AgencyPhone", n."Image"
+    FROM "rptdNOA"("criCertificateID") n
+    JOIN "tlnkProviderNOARequiredDocument" r ON r."CertificateID" = n."CertificateID"
+    JOIN "tlkpProviderRequiredDocument" d ON d."ProviderRequiredDocumentID" = r."ProviderRequiredDocumentID"
+    ORDER BY n."ProviderName", n."ChildName", d."ProviderRequiredDocument"
+$$;
+
+-- Notices in bulk (type 0 notices of action: the schedules in force on the effective date; type 1 terminations: the
+-- schedules that end on it) of the division, family, child and provider: a certificate each (with IncludeAllChildren,
+-- one for each family's children at a provider), saved as InsertCertificate saves one, in Spanish where the provider
+-- speaks Spanish; the certificates.
+CREATE OR REPLACE FUNCTION "sinsCertificate_Bulk"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" smallint DEFAULT 0,
+    "criPrintAddress" smallint DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
+RETURNS TABLE ("CertificateID" integer, "Spanish" boolean)
+LANGUAGE sql AS $$
+    WITH s AS (
+        SELECT DISTINCT ON (CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END)
+               s."ScheduleID", p."SpanishSpeaking", p."ProviderName", c."LastName", c."FirstName"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND CASE WHEN "criTypeID" = 1 THEN s."StopDate"::date = "criEffectiveDate"::date
+                   ELSE s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate" END
+        ORDER BY CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END, s."ScheduleID")
+    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID", "criPrintAddress", s."SpanishSpeaking", false,
+                               "criIncludeAllChildren", "criUserID"), s."SpanishSpeaking"
+    FROM s ORDER BY s."ProviderName", s."LastName", s."FirstName"
+$$;

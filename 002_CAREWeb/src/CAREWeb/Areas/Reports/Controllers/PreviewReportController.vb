@@ -10,6 +10,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         ''' </summary>
         Protected Overrides Sub OnActionExecuting(filterContext As System.Web.Mvc.ActionExecutingContext)
             MyBase.OnActionExecuting(filterContext)
+            Me.SetSecurityInformation("PreviewReport")
             Me._CAREDataRepository = New CAREData.CAREDataRepository(Me._CAREContext, Me.User.Identity.Name)
             Me.SetPrimaryRepository(Me._CAREDataRepository)
         End Sub
