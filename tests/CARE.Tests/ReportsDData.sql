@@ -5,7 +5,8 @@
 -- eligibility (a food program household of 8 under 50,000), the income record's wages of 2400 in two calculation lines (1,500 and 900),
 -- the payment's export date, a second payment (voucher 7002: 550 for 5 units at 100, 10% over) for March, a family
 -- fee of 50 for March, a queued payment for March (control number Q__T__), the primary parent's employer
--- (Acme __T__, Mondays 9 to 5) and need status, and the child's schedule on Mondays. Keys come from the identities.
+-- (Acme __T__, Mondays 9 to 5) and need status, the child's schedule on Mondays, a request for documentation (certificate of type
+-- 10) asking for W-9 __T__, and the certificate options the notices read. Keys come from the identities.
 DO $$
 DECLARE
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
@@ -84,4 +85,13 @@ BEGIN
     INSERT INTO "tblFamilyEmploymentScheduleDetail" ("FamilyEmploymentScheduleID", "Variable", "StartTime", "StopTime", "Hours")
     VALUES (id2, false, '1900-01-01 09:00', '1900-01-01 17:00', 8) RETURNING "FamilyEmploymentScheduleDetailID" INTO id;
     INSERT INTO "tblFamilyEmploymentScheduleDetailDay" ("FamilyEmploymentScheduleDetailID", "DayID") VALUES (id, 2);
+    id := "InsertCertificate"((SELECT "ScheduleID" FROM "tblSchedule" WHERE "ChildID" = kid), now()::timestamp, '2026-03-02', true, 'Docs __T__',
+                              10::smallint, 1::smallint, false, false, false, 1);
+    INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocumentCode", "ProviderRequiredDocument") VALUES ('W9', 'W-9 __T__') RETURNING "ProviderRequiredDocumentID" INTO id2;
+    INSERT INTO "tlnkProviderNOARequiredDocument" ("CertificateID", "ProviderRequiredDocumentID") VALUES (id, id2);
+    INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
+    SELECT (SELECT coalesce(max("OptionID"), 0) FROM "tlkpOption") + row_number() OVER (), o.n, o.v
+    FROM (VALUES ('CertificateFormat', '1'), ('ProviderNOAFormat', '0'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
+                 ('CertificateBarcode', 'False'), ('ReportTitle', '0'), ('CertificateHideScheduleStop', 'False')) o(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" x WHERE x."OptionName" = o.n);
 END $$;

@@ -230,6 +230,16 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J209_ProviderNoticesInBulkAndOneCertificatesRequestForDocumentation()
+        Dim criteria = "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat="
+        AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport", criteria & "0&EffectiveDate=03/02/2026"), "Kim Kid{T}|Provider {T}|Monday|3/2/2026")
+        AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport", criteria & "1&EffectiveDate=12/31/2026"), "Kim Kid{T}|Pat Fam{T}|Provider {T}")
+        Dim cert = Sql("SELECT max(""CertificateID"") FROM ""tcertCertificate"" WHERE ""Notes"" = 'Docs " & T & "'").ToString()
+        Assert.Contains("name=""CertificateID""", Site.GetPage("/Reports/ProviderNOAReport/Criteria/" & Prov))
+        AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReportSingle", "CertificateID=" & cert), "W-9 {T}|Kim Kid{T}|Docs {T}")
+    End Sub
+
+    <Fact>
     Public Sub J210_NonOperationalDays_CountedPerProvider()
         Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
         AssertPdf(file, "Closed {T}|Holiday {T}|1")

@@ -1695,15 +1695,20 @@ $$;
 -- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
 -- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
 -- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
+DO $$ BEGIN
+    IF to_regtype('"rptdNOASchedule"') IS NULL THEN
+        CREATE TYPE "rptdNOASchedule" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
+            "BirthDate" timestamp, "FamilyID" integer, "FamilyName" text, "FamilyFirstName" text, "FamilyLastName" text,
+            "SecondaryFamilyName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
+            "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+            "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "StopDate" timestamp, "EffectiveDate" timestamp,
+            "CreationDate" timestamp, "Notes" text, "Memo" text, "ProgramName" text, "ProgramCode" text, "SpecialistName" text,
+            "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text,
+            "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean);
+    END IF;
+END $$;
 CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision)
-RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
-               "BirthDate" timestamp, "FamilyID" integer, "FamilyName" text, "FamilyFirstName" text, "FamilyLastName" text,
-               "SecondaryFamilyName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
-               "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
-               "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "StopDate" timestamp, "EffectiveDate" timestamp,
-               "CreationDate" timestamp, "Notes" text, "Memo" text, "ProgramName" text, "ProgramCode" text, "SpecialistName" text,
-               "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text,
-               "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean)
+RETURNS SETOF "rptdNOASchedule"
 LANGUAGE sql STABLE AS $$
     SELECT t."CertificateID", cs."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."FirstName", c."LastName", c."BirthDate",
            f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryLastName",
@@ -1764,24 +1769,32 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL (SELECT * FROM a ORDER BY a."AgencyID" LIMIT 1) f ON true
 $$;
 
+-- The columns of a notice of action's rows (srptProviderNOA and the certificate layouts that print the same rows).
+DO $$ BEGIN
+    IF to_regtype('"rptdNOALine"') IS NULL THEN
+        CREATE TYPE "rptdNOALine" AS ("CertificateID" integer, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "ProviderName" text,
+            "FamilyName" text, "SecondaryFamilyName" text, "ProviderID" integer, "FamilyID" integer, "ChildID" integer, "ProviderType" text,
+            "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
+            "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "PlacerNOANotes" text,
+            "SpecialistName" text, "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text,
+            "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea,
+            "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "RegRateType" text, "RegFullTimeRate" numeric, "RegPartTimeRate" numeric,
+            "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "RegularWeekDay" text, "RegularStartTime" timestamp,
+            "RegularStopTime" timestamp, "Day of Week" text, "StarTime" timestamp, "VacationWeekDay" text, "VacationStartTime" timestamp,
+            "VacationStopTime" timestamp, "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text,
+            "FeeTotal" numeric, "NoFixedFees" boolean, "FooterAgency1_Location" text, "FooterAgency1_Telephone" text,
+            "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text, "FooterAgency2_Telephone" text,
+            "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text, "FooterAgency5_Telephone" text,
+            "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text,
+            "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text, "PlacerAgencyAddress" text,
+            "Memo" text, "ProgramCode" text, "BirthDate" timestamp);
+    END IF;
+END $$;
+
 -- The provider's notice of action for a certificate: each schedule's regular and vacation days side by side (a row a
 -- day, times and the first line's rate type and rates), its fees (tblScheduleFee) on the same rows and their total.
 CREATE OR REPLACE FUNCTION "srptProviderNOA"("criCertificateID" double precision DEFAULT 0)
-RETURNS TABLE ("CertificateID" integer, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "ProviderName" text,
-               "FamilyName" text, "SecondaryFamilyName" text, "ProviderID" integer, "FamilyID" integer, "ChildID" integer, "ProviderType" text,
-               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
-               "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "PlacerNOANotes" text,
-               "SpecialistName" text, "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text,
-               "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea,
-               "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "RegRateType" text, "RegFullTimeRate" numeric, "RegPartTimeRate" numeric,
-               "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "RegularWeekDay" text, "RegularStartTime" timestamp,
-               "RegularStopTime" timestamp, "Day of Week" text, "StarTime" timestamp, "VacationWeekDay" text, "VacationStartTime" timestamp,
-               "VacationStopTime" timestamp, "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text,
-               "FeeTotal" numeric, "NoFixedFees" boolean, "FooterAgency1_Location" text, "FooterAgency1_Telephone" text,
-               "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text, "FooterAgency2_Telephone" text,
-               "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text, "FooterAgency5_Telephone" text,
-               "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text,
-               "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text, "PlacerAgencyAddress" text)
+RETURNS SETOF "rptdNOALine"
 LANGUAGE sql STABLE AS $$
     SELECT n."CertificateID", n."ChildName", n."StartDate", n."StopDate", n."ScheduleID", n."ProviderName", n."FamilyName", n."SecondaryFamilyName",
            n."ProviderID", n."FamilyID", n."ChildID", n."ProviderType", n."ProviderAddress1", n."ProviderAddress2", n."ProviderCity", n."ProviderState",
@@ -1789,7 +1802,7 @@ LANGUAGE sql STABLE AS $$
            n."SpecialistPhone", n."AgencyName", n."AgencyStreetAddress", n."AgencyCityState", n."AgencyZipCode", n."AgencyPhone", n."AgencyFaxNumber",
            n."Image", n."RegWeeklyHours", n."VacWeeklyHours", r1."RateType", r1."FullTimeRate", r1."PartTimeRate", v1."RateType", v1."FullTimeRate",
            v1."PartTimeRate", r."WeekDay", r."StartTime", r."StopTime", r."WeekDay", r."StartTime", v."WeekDay", v."StartTime", v."StopTime",
-           fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType", tot.total, tot.k = 0, ft.*
+           fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType", tot.total, tot.k = 0, ft.*, n."Memo", n."ProgramCode", n."BirthDate"
     FROM "rptdNOA"("criCertificateID") n
     CROSS JOIN "rptdAgencyFooters"() ft
     CROSS JOIN LATERAL (SELECT sum(x."FeeAmount") total, count(*) k FROM "tblScheduleFee" x WHERE x."ScheduleID" = n."ScheduleID") tot
@@ -1868,4 +1881,360 @@ LANGUAGE sql AS $$
     SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID", "criPrintAddress", s."SpanishSpeaking", false,
                                "criIncludeAllChildren", "criUserID"), s."SpanishSpeaking"
     FROM s ORDER BY s."ProviderName", s."LastName", s."FirstName"
+$$;
+
+-- A notice's rates: each line of the certificate's schedules at its full-time and part-time rate (care times 1 and 2).
+CREATE OR REPLACE FUNCTION "srptProviderNOA_subOtherRates"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RateType" text, "CareTime" text, "PaymentType" text, "Description" text, "Rate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT rt."RateType", ct."CareTime", pt."PaymentType", g."ProgramName", CASE ct."CareTimeID" WHEN 1 THEN d."FullTimeRate" ELSE d."PartTimeRate" END
+    FROM "tcertSchedule" cs
+    JOIN "tblScheduleDetail" d ON d."ScheduleID" = cs."ScheduleID"
+    JOIN "tlkpCareTime" ct ON ct."CareTimeID" IN (1, 2)
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = d."ProgramID"
+    WHERE cs."CertificateID" = "criCertificateID" AND CASE ct."CareTimeID" WHEN 1 THEN d."FullTimeRate" ELSE d."PartTimeRate" END IS NOT NULL
+    ORDER BY d."ScheduleDetailID", ct."CareTimeID"
+$$;
+
+-- The children of a termination notice.
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_Placer_Children"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT n."ChildName" FROM "rptdNOA"("criCertificateID") n ORDER BY n."ChildLastName", n."ChildFirstName"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_GARNOBEX_Children"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptProviderNOATerm_Placer_Children"("criCertificateID")
+$$;
+
+-- The regional market rate (full time) of the certificate's first line, for the child's age on the effective date.
+CREATE OR REPLACE FUNCTION "srptCertificate_TALREVAN_RMR"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RMR" text, "RMRSpanish" text) LANGUAGE sql STABLE AS $$
+    SELECT to_char(r, 'FM$999,990.00'), to_char(r, 'FM$999,990.00') FROM (
+        SELECT "ppRMR"(d."ProgramID", cs."ProviderID", 1, coalesce(d."RateTypeID", 2), "ppAge"(c."BirthDate", t."EffectiveDate"), t."EffectiveDate") r
+        FROM "tcertCertificate" t JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID" JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+        JOIN "tblScheduleDetail" d ON d."ScheduleID" = cs."ScheduleID"
+        WHERE t."CertificateID" = "criCertificateID" ORDER BY d."ScheduleDetailID" LIMIT 1) x
+$$;
+
+-- Certificate layouts that print a notice's rows, and those that print the certificate lines (with the agency's fax).
+CREATE OR REPLACE FUNCTION "srptCertificate_TALREVAN_CAREnet"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdNOALine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptProviderNOA"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_AldeRo"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdNOALine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptProviderNOA"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_CombinedSchedule"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptCertificate_Default"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Bananas"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RateBook" boolean, "Dinner" boolean, "SeverelyHandicapped" boolean, "Evening" boolean, "Saturday" boolean, "Variable"
+               boolean, "RateType" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "FullTimeRate"
+               numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ScheduleDetailID"
+               integer, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean,
+               "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "Breakfast" boolean, "Lunch" boolean, "Snack" boolean,
+               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ScheduleType" text, "TotalHours" numeric,
+               "ProviderID" integer, "ProviderPayeeName" text, "Memo" text, "FeeAmount" numeric, "ProviderType" text, "FeeDate" timestamp,
+               "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean,
+               "PayActual" boolean, "PaidByParent" boolean, "SiblingDiscount" boolean, "ScheduleID" integer, "ParentAddress" text, "ChildID"
+               integer, "BirthDate" timestamp, "FamilyID" integer, "StartDate" timestamp, "StopDate" timestamp, "FullTimeFee" numeric,
+               "PartTimeFee" numeric, "Barcode" text, "AgencyPhone" text, "Extension" text, "ParentName" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Image" bytea, "FamilyFeeType"
+               smallint, "ProviderPayeeLabelSpanish" text, "FaxNumber" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."RateBook", x."Dinner", x."SeverelyHandicapped", x."Evening", x."Saturday", x."Variable", x."RateType", x."StartTime",
+           x."StopTime", x."Hours", x."WeeklyHours", x."FullTimeRate", x."PartTimeRate", x."FullTimeCoPay", x."PartTimeCoPay",
+           x."ProgramCode", x."ScheduleDetailID", x."Sunday", x."Monday", x."Tuesday", x."Wednesday", x."Thursday", x."Friday", x."Weekend",
+           x."SpecialNeeds", x."ExceptionalNeeds", x."Breakfast", x."Lunch", x."Snack", x."AgencyName", x."Address1", x."AgencyCSZ",
+           x."SpecialistName", x."ScheduleType", x."TotalHours", x."ProviderID", x."ProviderPayeeName", x."Memo", x."FeeAmount",
+           x."ProviderType", x."FeeDate", x."ProviderTypeID", x."ProviderPayeeLabel", x."AboveRMR", x."NonZeroCoPay", x."PayEnrolled",
+           x."PayActual", x."PaidByParent", x."SiblingDiscount", x."ScheduleID", x."ParentAddress", x."ChildID", x."BirthDate",
+           x."FamilyID", x."StartDate", x."StopDate", x."FullTimeFee", x."PartTimeFee", x."Barcode", x."AgencyPhone", x."Extension",
+           x."ParentName", x."ProviderAddress1", x."ProviderAddress2", x."ProviderCity", x."ProviderState", x."ProviderZipCode", x."Image",
+           x."FamilyFeeType", x."ProviderPayeeLabelSpanish", a."FaxNumber"
+    FROM "srptCertificate_Default"("criCertificateID") x LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+$$;
+
+-- J209, the certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
+-- provider type, the first agency, the specialist, the income record and family fee (the fee schedule of the family's size
+-- and income) on the effective date, the first fee, the certificate's signature and the first line (regular, else vacation).
+CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision)
+RETURNS TABLE (n "rptdNOASchedule", f "tblFamily", p "tblProvider", s "tblSchedule", ty "tlkpProviderType", a "tblAgency", sp "tlkpSpecialist",
+               h "tblFamilyIncomeFeeHistory", "FTFee" numeric, "PTFee" numeric, "FeeRateTypeCode" text, fe "tblScheduleFee",
+               ci "tcertCertificateImage", d1 "tblScheduleDetail")
+LANGUAGE sql STABLE AS $$
+    SELECT n, f, p, s, ty, (SELECT x FROM "tblAgency" x ORDER BY x."AgencyID" LIMIT 1),
+           (SELECT x FROM "rptbSpecialist"(f."FamilyID") y JOIN "tlkpSpecialist" x ON x."SpecialistID" = y."SpecialistID"), h,
+           fee."FTFee", fee."PTFee", fee."RateTypeCode",
+           (SELECT x FROM "tblScheduleFee" x WHERE x."ScheduleID" = n."ScheduleID" ORDER BY x."FeeDate", x."ScheduleFeeID" LIMIT 1),
+           (SELECT x FROM "tcertCertificateImage" x WHERE x."CertificateID" = n."CertificateID" ORDER BY x."CertificateImageID" DESC LIMIT 1),
+           (SELECT x FROM "tblScheduleDetail" x JOIN "rptdScheduleDays"(n."ScheduleID") d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+            ORDER BY d."Vacation", d."N" LIMIT 1)
+    FROM "rptdNOA"(cert) n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID" JOIN "tblSchedule" s ON s."ScheduleID" = n."ScheduleID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", n."EffectiveDate") h ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee", t."RateTypeCode" FROM "tsysFamilyFee" x LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = x."RateTypeID"
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0) AND x."EffectiveDate" <= n."EffectiveDate"
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+$$;
+
+-- J209, a certificate's heading: each schedule with its family fee (the fee schedule of the family's size and income) (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Dratarex"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ProgramName" text, "ProviderID" integer,
+               "ProviderPayeeName" text, "Memo" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR"
+               boolean, "NonZeroCoPay" boolean, "SiblingDiscount" boolean, "ScheduleID" integer, "ParentName" text, "ParentAddress" text,
+               "ChildName" text, "ChildID" integer, "BirthDate" timestamp, "FamilyID" integer, "StartDate" timestamp, "StopDate" timestamp,
+               "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeEffectiveDate" timestamp, "AgencyPhone" text, "Extension" text,
+               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Image"
+               bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."AgencyName", (b.a)."Address1", (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.n)."SpecialistName", (b.n)."ProgramName",
+           (b.n)."ProviderID", coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."Memo", (b.n)."ProviderType", (b.p)."ProviderTypeID", 'Provider',
+           coalesce((b.d1)."FullTimeRate" > "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, coalesce((b.d1)."RateTypeID", 2), "ppAge"((b.n)."BirthDate",
+           (b.n)."EffectiveDate"), (b.n)."EffectiveDate"), false), coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR coalesce((b.d1)."PartTimeCoPay", 0) <> 0,
+           (b.s)."SiblingDiscount", (b.n)."ScheduleID", (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."ChildName", (b.n)."ChildID",
+           (b.n)."BirthDate", (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate", b."FTFee", b."PTFee", (b.h)."EffectiveDate", (b.a)."Phone", (b.a)."Extension",
+           (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL)
+RETURNS TABLE ("RegularPayActualEnrolled" text, "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp,
+               "RegularHours" numeric, "RegularRateType" text, "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric,
+               "RegularVariable" boolean, "VacationWeekDay" text, "VacationStartTime" timestamp, "VacationStopTime" timestamp,
+               "VacationHours" numeric, "VacationRateType" text, "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric,
+               "VacationVariable" boolean, "RegularFullTimeCoPay" numeric, "ProviderID" integer, "Memo" text, "ProviderType" text,
+               "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR" boolean, "NonZeroCoPay" boolean, "SiblingDiscount" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "PaidByAgency" boolean, "PaidByParent" boolean, "SpecialistLastNameSort" text,
+               "SpecialistFirstNameSort" text, "ParentLastNameSort" text, "ParentFirstNameSort" text, "ProviderPayeeName" text, "GroupID"
+               integer, "ChildID" integer, "BirthDate" timestamp, "RegularPartTimeCoPay" numeric, "VacationFullTimeCoPay" numeric,
+               "VacationPartTimeCoPay" numeric, "VacationPayActualEnrolled" text, "RegularVacationID" integer, "ProgramName" text,
+               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ParentAddress" text, "FamilyID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "AgencyPhone" text, "Extension" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ParentFirstName" text,
+               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN r."DayID" IS NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, r."WeekDay",
+           r."StartTime", r."StopTime", r."Hours", r."RateType", r."FullTimeRate", r."PartTimeRate", r."Variable", v."WeekDay",
+           v."StartTime", v."StopTime", v."Hours", v."RateType", v."FullTimeRate", v."PartTimeRate", v."Variable", (SELECT x."FullTimeCoPay"
+           FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = r."ScheduleDetailID"), (b.n)."ProviderID", (b.n)."Memo", (b.n)."ProviderType",
+           (b.p)."ProviderTypeID", 'Provider', coalesce((b.d1)."FullTimeRate" > "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, coalesce((b.d1)."RateTypeID",
+           2), "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate"), false), coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR
+           coalesce((b.d1)."PartTimeCoPay", 0) <> 0, (b.s)."SiblingDiscount", (b.fe)."FeeAmount", (b.fe)."FeeDate", NOT (b.s)."PayFamily", (b.s)."PayFamily",
+           (b.sp)."LastName", (b.sp)."FirstName", (b.f)."PrimaryLastName", (b.f)."PrimaryFirstName", coalesce((b.p)."PayeeName", (b.p)."ProviderName"),
+           (b.n)."FamilyID", (b.n)."ChildID", (b.n)."BirthDate", (SELECT x."PartTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" =
+           r."ScheduleDetailID"), (SELECT x."FullTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = v."ScheduleDetailID"),
+           (SELECT x."PartTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = v."ScheduleDetailID"), CASE WHEN v."DayID" IS
+           NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, CASE WHEN r."DayID" IS NULL AND
+           v."DayID" IS NOT NULL THEN 2 ELSE 1 END, (b.n)."ProgramName", (b.a)."AgencyName", (b.a)."Address1", (b.a)."City" || ', ' || (b.a)."State" || ' ' ||
+           (b.a)."ZipCode", (b.n)."SpecialistName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate",
+           (b.n)."ScheduleID", b."FTFee", b."PTFee", (b.h)."EffectiveDate", b."FeeRateTypeCode", (b.a)."Phone", (b.a)."Extension", (b.n)."ProviderAddress1",
+           (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
+           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- The columns of the certificate layout of format 6 (certificate type 6 and 12, and the family certificate of format 4).
+DO $$ BEGIN
+    IF to_regtype('"rptdCertificateLayout6"') IS NULL THEN
+        CREATE TYPE "rptdCertificateLayout6" AS ("VacationVariable" boolean, "VacationSaturday" boolean, "RegularSaturday" boolean, "RegularVariable" boolean, "RegularRateType"
+            text, "RegularWeeklyHours" numeric, "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularScheduleDetailID"
+            integer, "VacationRateType" text, "VacationWeeklyHours" numeric, "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric,
+            "VacationScheduleDetailID" integer, "VacationSunday" boolean, "VacationMonday" boolean, "VacationTuesday" boolean,
+            "VacationWednesday" boolean, "VacationThursday" boolean, "VacationFriday" boolean, "RegularSunday" boolean, "RegularMonday"
+            boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean, "AgencyName"
+            text, "AgencyPhone" text, "AgencyAddress" text, "SpecialistName" text, "SpecialistExtension" text, "ScheduleID" integer,
+            "ChildName" text, "ChildID" integer, "BirthDate" timestamp, "ProgramCode" text, "FeeAmount" numeric, "FeeDate" timestamp, "Memo"
+            text, "SiblingDiscount" boolean, "FamilyID" integer, "ParentName" text, "ParentAddress" text, "StartDate" timestamp, "StopDate"
+            timestamp, "HomePhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text, "ProviderType" text, "PayeeName"
+            text, "ProviderPhoneNumber" text, "ProviderMailingAddress" text, "WorkPhone" text, "EffectiveDate" timestamp, "Image" bytea,
+            "AgencyRepImage" text, "RegularHours" numeric, "VacationHours" numeric, "ProviderMailingAddress1" text, "ProviderCityStateZip"
+            text);
+    END IF;
+END $$;
+
+-- J209, a certificate: each schedule with its first regular and vacation lines and their weekdays (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdCertificateLayout6"
+LANGUAGE sql STABLE AS $$
+    SELECT v."Variable", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 7), EXISTS
+           (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 7), r."Variable", r."RateType",
+           (b.n)."RegWeeklyHours", r."FullTimeRate", r."PartTimeRate", r."ScheduleDetailID", v."RateType", (b.n)."VacWeeklyHours", v."FullTimeRate",
+           v."PartTimeRate", v."ScheduleDetailID", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND
+           z."DayID" = 1), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 2), EXISTS
+           (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 3), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 6), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 1), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 2), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 3), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 6), (b.a)."AgencyName", (b.a)."Phone", concat_ws(', ',
+           (b.a)."Address1", (b.a)."City", (b.a)."State" || ' ' || (b.a)."ZipCode"), (b.n)."SpecialistName", (b.sp)."Extension", (b.n)."ScheduleID", (b.n)."ChildName",
+           (b.n)."ChildID", (b.n)."BirthDate", (b.n)."ProgramCode", (b.fe)."FeeAmount", (b.fe)."FeeDate", (b.n)."Memo", (b.s)."SiblingDiscount", (b.n)."FamilyID",
+           (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."StartDate", (b.n)."StopDate", (b.f)."PrimaryHomePhone", (b.n)."ProviderID",
+           (b.n)."ProviderName", concat_ws(' ', (b.p)."Address1", (b.p)."Address2"), (b.n)."ProviderType", coalesce((b.p)."PayeeName", (b.p)."ProviderName"),
+           (b.p)."Phone", concat_ws(' ', coalesce((b.p)."MailAddress1", (b.p)."Address1"), coalesce((b.p)."MailCity", (b.p)."City") || ', ' ||
+           coalesce((b.p)."MailState", (b.p)."State") || ' ' || coalesce((b.p)."MailZipCode", (b.p)."ZipCode")), (b.f)."PrimaryWorkPhone", (b.n)."EffectiveDate",
+           (b.n)."Image", (b.ci)."Image", r."Hours", v."Hours", coalesce((b.p)."MailAddress1", (b.p)."Address1"), (b.p)."City" || ', ' || (b.p)."State" || ' ' ||
+           (b.p)."ZipCode"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, the family certificate of the same layout: the same rows.
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdCertificateLayout6" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptCertificate_Default_obvoToRenroRio"("criCertificateID") $$;
+
+-- J209, the child care service agreement: each schedule's first line, its weekdays, meals and fees (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptChildCareServiceAgreement"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "ProviderName" text, "ProviderAddress" text, "ProviderPhone" text, "ParentName" text, "FamilyID" integer,
+               "ParentAddress" text, "ParentCity" text, "ParentState" text, "ParentZipCode" text, "ChildName" text, "ChildID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "PrivateFamily" boolean, "Sunday" boolean, "Monday"
+               boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean, "StartTime"
+               timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "ProgramCode" text, "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "FullFeeRate" numeric,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."AgencyName", (b.n)."ProviderName", concat_ws(' ', (b.p)."Address1", (b.p)."Address2"), (b.p)."Phone", (b.n)."FamilyName", (b.n)."FamilyID",
+           concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.f)."City", (b.f)."State", (b.f)."ZipCode", (b.n)."ChildName", (b.n)."ChildID", (b.n)."StartDate",
+           (b.n)."StopDate", (b.n)."ScheduleID", (b.s)."PayFamily", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" =
+           false AND z."DayID" = 1), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" =
+           2), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 3), EXISTS (SELECT 1
+           FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 6), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 7), (b.d1)."StartTime", (b.d1)."StopTime", (b.d1)."Hours",
+           (b.d1)."WeeklyHours", b."FTFee", b."PTFee", (b.n)."ProgramCode", (b.d1)."Breakfast", (b.d1)."Lunch", (b.d1)."Snack", (b.d1)."Dinner",
+           (b.d1)."FullFeeRate", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, a certificate a row a regular day (time in and out, hours) with the certificate text (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyCSZ" text, "Phone" text, "ProviderName" text, "ProviderMailCSZ" text, "ProviderID" integer, "PayeeName" text,
+               "ProviderPhone" text, "ProviderMainCSZ" text, "ProviderType" text, "FamilyID" integer, "ChildID" integer, "BirthDate"
+               timestamp, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean, "WeekDay" text,
+               "Variable" boolean, "TimeInOut" text, "Hours" numeric, "Memo" text, "CertificateText" text, "PaymentType" text,
+               "ChildLastName" text, "ChildFirstName" text, "CertificateID" integer, "PrimaryFirstName" text, "PrimaryLastName" text,
+               "SecondaryFirstName" text, "SecondaryLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
+               "Address2" text, "ProviderAddress1" text, "ProviderAddress2" text, "MailAddress1" text, "MailAddress2" text, "FamilyAddress1"
+               text, "FamilyAddress2" text, "VariableHours" numeric, "ContractedHours" numeric, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.a)."Phone", (b.n)."ProviderName", coalesce((b.p)."MailCity", (b.p)."City") || ', ' ||
+           coalesce((b.p)."MailState", (b.p)."State") || ' ' || coalesce((b.p)."MailZipCode", (b.p)."ZipCode"), (b.n)."ProviderID", coalesce((b.p)."PayeeName",
+           (b.p)."ProviderName"), (b.p)."Phone", (b.p)."City" || ', ' || (b.p)."State" || ' ' || (b.p)."ZipCode", (b.n)."ProviderType", (b.n)."FamilyID", (b.n)."ChildID",
+           (b.n)."BirthDate", (b.n)."StartDate", (b.n)."StopDate", (b.s)."PayEnrolled", (b.s)."PayActual", r."WeekDay", (b.d1)."Variable", to_char(r."StartTime",
+           'HH12:MI AM') || ' - ' || to_char(r."StopTime", 'HH12:MI AM'), (b.d1)."Hours", (b.n)."Memo", (SELECT x."CertificateText" FROM
+           "srptCertificate_Text"(false) x LIMIT 1), (SELECT x."PaymentType" FROM "tlkpPaymentType" x WHERE x."PaymentTypeID" =
+           (b.d1)."PaymentTypeID"), (b.n)."ChildLastName", (b.n)."ChildFirstName", (b.n)."CertificateID", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
+           (b.f)."SecondaryFirstName", (b.f)."SecondaryLastName", (b.sp)."FirstName", (b.sp)."LastName", (b.a)."Address1", (b.a)."Address2", (b.n)."ProviderAddress1",
+           (b.n)."ProviderAddress2", (b.a)."Address1", (b.a)."Address2", (b.f)."Address1", (b.f)."Address2", CASE WHEN (b.d1)."Variable" THEN (b.d1)."WeeklyHours" END,
+           (b.n)."RegWeeklyHours", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- J209, a certificate a row a day (regular and vacation times) with the rates by rate type, the agency's and the market's (a) (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_WellaTec"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "StartDate" timestamp, "StopDate" timestamp, "AgencyName" text, "DayOfWeek" text, "VacTime" text,
+               "RegTime" text, "ProviderID" integer, "LicenseNo" text, "ProviderAPID" text, "ProviderPayeeName" text, "SpecialistName" text,
+               "SpecialistEmail" text, "ScheduleID" integer, "ChildName" text, "BirthDate" timestamp, "ParentName" text, "SchoolName" text,
+               "SchoolTrackName" text, "TotalHours" numeric, "OtherRates" text, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "RateDescription" text, "AgeGroup" text, "EffectiveDate" timestamp, "rHrFullTime" numeric, "aHrFullTime" numeric,
+               "rHrPartTime" numeric, "aHrPartTime" numeric, "rDailyFullTime" numeric, "aDailyFullTime" numeric, "rDailyPartTime" numeric,
+               "aDailyPartTime" numeric, "rWeeklyFullTime" numeric, "aWeeklyFullTime" numeric, "rWeeklyPartTime" numeric, "aWeeklyPartTime"
+               numeric, "rMonthlyFullTime" numeric, "aMonthlyFullTime" numeric, "rMonthlyPartTime" numeric, "aMonthlyPartTime" numeric,
+               "Memo" text, "ProviderPhone" text, "ParentPhone" text, "SpecialistPhone" text, "ProviderAddress1" text, "ProviderAddress2"
+               text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Variable" boolean, "ProviderTypeCode" text, "Image"
+               bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.n)."CertificateID", (b.n)."StartDate", (b.n)."StopDate", (b.a)."AgencyName", r."WeekDay", to_char(v."StartTime", 'HH12:MI AM') || ' - ' ||
+           to_char(v."StopTime", 'HH12:MI AM'), to_char(r."StartTime", 'HH12:MI AM') || ' - ' || to_char(r."StopTime", 'HH12:MI AM'),
+           (b.n)."ProviderID", (b.p)."LicenseNoPreSchool", (b.p)."ProviderAPID", coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."SpecialistName",
+           (b.sp)."Email", (b.n)."ScheduleID", (b.n)."ChildName", (b.n)."BirthDate", (b.n)."FamilyName", (SELECT y."SchoolName" FROM "tlnkChildSchool" x JOIN
+           "tblSchool" y ON y."SchoolID" = x."SchoolID" WHERE x."ChildID" = (b.n)."ChildID" ORDER BY x."StartDate" DESC NULLS LAST LIMIT 1),
+           (SELECT y."SchoolTrack" FROM "tlnkChildSchool" x JOIN "tlkpSchoolTrack" y ON y."SchoolTrackID" = x."SchoolTrackID" WHERE
+           x."ChildID" = (b.n)."ChildID" ORDER BY x."StartDate" DESC NULLS LAST LIMIT 1), (b.n)."RegWeeklyHours", (SELECT string_agg(o."RateType" ||
+           ' ' || o."CareTime" || ' ' || o."Rate", ', ') FROM "srptProviderNOA_subOtherRates"((b.n)."CertificateID") o), b."FTFee",
+           b."PTFee", (SELECT x."RateType" FROM "tlkpRateType" x WHERE x."RateTypeID" = (b.d1)."RateTypeID"), (SELECT ab."AgeBracket" FROM
+           "tlkpAgeBracket" ab WHERE ab."MinAge" <= "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate") AND ab."MaxAge" > "ppAge"((b.n)."BirthDate",
+           (b.n)."EffectiveDate") ORDER BY ab."MinAge" DESC LIMIT 1), (b.n)."EffectiveDate", CASE WHEN (b.d1)."RateTypeID" = 1 THEN (b.d1)."FullTimeRate"
+           END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 1, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 1, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN
+           (b.d1)."RateTypeID" = 2 THEN (b.d1)."FullTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 2 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 2,
+           "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 2 THEN (b.d1)."PartTimeRate" END, CASE
+           WHEN (b.d1)."RateTypeID" = 2 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 2, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN (b.d1)."FullTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 3, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN
+           (b.d1)."RateTypeID" = 3 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 3,
+           "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN (b.d1)."FullTimeRate" END, CASE
+           WHEN (b.d1)."RateTypeID" = 4 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 4, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 4, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, (b.n)."Memo",
+           (b.p)."Phone", (b.f)."PrimaryHomePhone", (b.n)."SpecialistPhone", (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity",
+           (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.d1)."Variable", (b.ty)."ProviderTypeCode", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- J209, a certificate: each schedule's first line, its hours a weekday, rate and provider kind (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_ZenvoTra"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ProgramCostCenter" text, "CareTime" text, "RateType" text, "SunHrs" numeric, "SatHrs" numeric, "FriHrs" numeric, "ThursHrs"
+               numeric, "WedHrs" numeric, "TuesHrs" numeric, "MonHrs" numeric, "Amount" numeric, "nonschool" boolean, "StartDate" timestamp,
+               "ProviderID" integer, "ProviderPayeeName" text, "ParentName" text, "Exempt" boolean, "SchoolDistrictsSite" boolean,
+               "ChildCareCenter" boolean, "FamilyChildCareHome" boolean, "ContactName" text, "ParentAddress" text, "FamilyID" integer,
+               "AgencyName" text, "AgencyRepImageDate" timestamp, "ScheduleID" integer, "ChildAgeExtended" text, "ChildID" integer,
+               "ChildName" text, "BirthDate" timestamp, "ProgramCode" text, "ProviderAPID" text, "MailAddress1" text, "MailAgencyCSZ" text,
+               "SpecialistName" text, "ProviderPhone" text, "ParentHomePhone" text, "ParentWorkPhoneExtension" text, "ParentWorkPhone" text,
+               "SpecialistPhone" text, "AgencyPhone" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "CoPay" boolean, "Memo" text, "Image" bytea, "AgencyRepImage" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT g."CostCenter" FROM "tblProgram" g WHERE g."ProgramID" = (b.d1)."ProgramID"), (SELECT x."CareTime" FROM "tlkpCareTime" x
+           WHERE x."CareTimeID" = 1), (SELECT x."RateType" FROM "tlkpRateType" x WHERE x."RateTypeID" = (b.d1)."RateTypeID"),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 1), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 7),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 6), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 5),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 4), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 3),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 2), (b.d1)."FullTimeRate", true, (b.n)."StartDate", (b.n)."ProviderID",
+           coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."FamilyName", coalesce((b.ty)."ProviderTypeExempt", false), coalesce((b.ty)."ProviderType"
+           ILIKE '%school%', false), coalesce((b.ty)."ProviderType" ILIKE '%center%', false), coalesce((b.ty)."ProviderType" ILIKE '%home%', false),
+           (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.a)."AgencyName", (b.ci)."EntryDate", (b.n)."ScheduleID",
+           date_part('year', age((b.n)."EffectiveDate", (b.n)."BirthDate"))::int || ' years ' || date_part('month', age((b.n)."EffectiveDate",
+           (b.n)."BirthDate"))::int || ' months', (b.n)."ChildID", (b.n)."ChildName", (b.n)."BirthDate", (b.n)."ProgramCode", (b.p)."ProviderAPID", (b.a)."Address1",
+           (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.n)."SpecialistName", (b.p)."Phone", (b.f)."PrimaryHomePhone", NULL::text,
+           (b.f)."PrimaryWorkPhone", (b.n)."SpecialistPhone", (b.a)."Phone", (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity",
+           (b.n)."ProviderState", (b.n)."ProviderZipCode", coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR coalesce((b.d1)."PartTimeCoPay", 0) <> 0, (b.n)."Memo",
+           (b.n)."Image", (b.ci)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
 $$;
