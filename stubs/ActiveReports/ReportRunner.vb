@@ -430,7 +430,9 @@ Namespace GrapeCity.ActiveReports
                     If Not Summaries.ContainsKey(tb) Then Summaries(tb) = New Summary()
                     tb.Bind(Summaries(tb).Result(tb.SummaryFunc))
                 ElseIf Source(tb) IsNot Nothing Then
-                    tb.Bind(Eval(Source(tb)))
+                    ' A designer's text expression that gives nothing (an aggregate it can't work out) leaves the value that code set.
+                    Dim v = Eval(Source(tb))
+                    If v IsNot Nothing OrElse Not String.IsNullOrEmpty(tb.DataField) Then tb.Bind(v)
                 End If
             ElseIf TypeOf c Is ReportInfo Then
                 c.Bind(PageText(DirectCast(c, ReportInfo).FormatString, R.PageNumber, Doc.Pages.Count))

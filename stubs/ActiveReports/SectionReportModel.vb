@@ -477,11 +477,24 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
             [Integer] = 1
             Int32 = 2
             BigInt = 3
+            [Boolean] = 2
         End Enum
 
+        Private _value As Object
         Public Property Key As String
         Public Property [Type] As DataType
+        ' The report controllers hand each value over as text, with the SqlDbType as its Type (Bit = 2):
+        ' a Boolean's text is read back as a Boolean, the type that the reports take it as.
         Public Property Value As Object
+            Get
+                Dim flag As Boolean
+                If Type = DataType.Boolean AndAlso TypeOf _value Is String AndAlso Boolean.TryParse(CStr(_value), flag) Then Return flag
+                Return _value
+            End Get
+            Set(value As Object)
+                _value = value
+            End Set
+        End Property
         Public Property PromptUser As Boolean
     End Class
 

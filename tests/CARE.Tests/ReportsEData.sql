@@ -15,25 +15,12 @@ DECLARE
     pt int := (SELECT "PaymentTypeID" FROM "tlkpPaymentType" WHERE "PaymentType" = 'Care __T__');
     rt int; ct int; ab int; ptp int; rmr int; rb int; rbd int; dd int; grp int; o1 int; o2 int;
     sd int := (SELECT coalesce(max("SchoolDistrictID"), 0) + 1 FROM "tlkpSchoolDistrict");
-    k text[];
 BEGIN
-    -- Other tests add lookups with the highest key plus one: the identities go on past them.
-    FOREACH k SLICE 1 IN ARRAY ARRAY[['tlkpRateType', 'RateTypeID'], ['tlkpCareTime', 'CareTimeID'], ['tlkpAgeBracket', 'AgeBracketId'],
-        ['tlkpProviderType', 'ProviderTypeID'], ['tblRateBook', 'RateBookID'], ['tlkpRateBookDetailDescription', 'RateBookDetailDescriptionID'],
-        ['tblRateBookDetail', 'RateBookDetailID'], ['tblRateBookDetailRate', 'RateBookDetailRateID'], ['tlkpRMRDescription', 'RMRDescriptionID'],
-        ['tlkpRegionalMarketRate', 'RegionalMarketRateID'], ['tlkpGroup', 'GroupID'], ['tlnkSecurity', 'SecurityID'],
-        ['tlnkFamilySecurity', 'FamlySecurityID'], ['tlnkProviderSecurity', 'ProviderSecurityID'],
-        ['tlkpTrustlineResults', 'TrustlineResultsID'], ['tlkpStatus', 'StatusID'], ['tlkpChildStatus', 'ChildStatusID'],
-        ['tlkpProviderStatus', 'ProviderStatusID'], ['tlnkFamilyStatus', 'FamilyStatusID'], ['tlkpProviderRequiredDocument', 'ProviderRequiredDocumentID'],
-        ['tlnkProviderRequestDocumentation', 'ProviderRequestDocumentationID'], ['tlkpProviderNOATemplate', 'ProviderNOATemplateID'],
-        ['tlnkProviderRequestDocumentationDetail', 'ProviderRequestDocumentationDetailID'], ['tblClassroomTeacher', 'ClassroomTeacherID'],
-        ['tlnkProviderReminder', 'ProviderReminderID'], ['tblProgramTransfer', 'ProgramTransferID'], ['tblProviderGarnishment', 'ProviderGarnishmentID'], ['tblCheck', 'CheckID'], ['tblStage1Invoicing', 'Stage1InvoicingID'], ['tblProviderPaymentWaivedDelinquentFee', 'ProviderPaymentWaivedDelinquentFeeID'], ['tblFamilyIncomeFeeHistory', 'IncomeFeeID']] LOOP
-        EXECUTE format('SELECT setval(pg_get_serial_sequence(%L, %L), greatest(nextval(pg_get_serial_sequence(%L, %L)), (SELECT coalesce(max(%I), 0) + 1 FROM %I)))',
-                       '"' || k[1] || '"', k[2], '"' || k[1] || '"', k[2], k[2], k[1]);
-    END LOOP;
     INSERT INTO "tlkpRateType" ("RateType") VALUES ('Monthly __T__') RETURNING "RateTypeID" INTO rt;
     INSERT INTO "tlkpCareTime" ("CareTime") VALUES ('Full __T__') RETURNING "CareTimeID" INTO ct;
-    INSERT INTO "tlkpAgeBracket" ("AgeBracket", "MinAge") VALUES ('Toddler __T__', 2) RETURNING "AgeBracketId" INTO ab;
+    -- Age brackets and family statuses have one-byte keys: the tests share one of each.
+    SELECT "AgeBracketId" INTO ab FROM "tlkpAgeBracket" WHERE "AgeBracket" = 'Toddler E';
+    IF ab IS NULL THEN INSERT INTO "tlkpAgeBracket" ("AgeBracket", "MinAge") VALUES ('Toddler E', 2) RETURNING "AgeBracketId" INTO ab; END IF;
     INSERT INTO "tlkpProviderType" ("ProviderType", "ProviderTypeExempt") VALUES ('Center __T__', false) RETURNING "ProviderTypeID" INTO ptp;
     INSERT INTO "tblAPLedger" ("LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
         "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
@@ -74,7 +61,8 @@ BEGIN
         "TrustlineResultsID" = rt, "TrustlineResultsDate" = '2026-02-07',
         "TrustlineSpecialistID" = (SELECT "SpecialistID" FROM "tlkpSpecialist" WHERE "LastName" = 'Spec__T__') WHERE "ProviderID" = prov;
     UPDATE "tblAPLedger" SET "ExportDate" = '2026-03-07' WHERE "ProviderID" = prov AND "Exported";
-    INSERT INTO "tlkpStatus" ("Status", "RedFlag", "StatusInactive") VALUES ('Moving __T__', true, false) RETURNING "StatusID" INTO rt;
+    SELECT "StatusID" INTO rt FROM "tlkpStatus" WHERE "Status" = 'Moving E';
+    IF rt IS NULL THEN INSERT INTO "tlkpStatus" ("Status", "RedFlag", "StatusInactive") VALUES ('Moving E', true, false) RETURNING "StatusID" INTO rt; END IF;
     INSERT INTO "tlnkFamilyStatus" ("FamilyID", "StatusID", "StatusStartDate", "StatusMemo") VALUES (fam, rt, '2026-02-01', 'Memo fam __T__');
     INSERT INTO "tlkpChildStatus" ("ChildStatus", "ChildStatusRedFlag", "ChildStatusInactive") VALUES ('Waiting __T__', false, false) RETURNING "ChildStatusID" INTO rt;
     INSERT INTO "tlnkChildStatus" ("ChildStatusID", "ChildID", "StatusID", "StatusStartDate", "StatusMemo")

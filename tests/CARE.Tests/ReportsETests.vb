@@ -61,7 +61,7 @@ Public Class ReportsETests
     <InlineData("VoidedPaymentReport/DisplayReport", "DivisionID=1&DataSource=1&StartDate=4/1/2026&StopDate=4/30/2026", "7002|{Kid}|321.0900|4/2/2026")>
     <InlineData("WaivedFeeReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|$2,345.67|Kid{T}, Kim|Program {T}")>
     <InlineData("RateBookReport/DisplayReport", "RateBookName_Criteria={Book}&StartDate=1/1/2026&StopDate=12/31/2026", "Book {T}|Toddler care {T}|876.5400|432.1000")>
-    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler {T}|11.2200")>
+    <InlineData("RegionalMarketRateReport/DisplayReport", "RMREffectiveDate=1/1/2026", "Center {T}|Toddler E|11.2200")>
     <InlineData("SchoolDistrictReport/DisplayReport", "ID=0", "School {T}|District {T}")>
     <InlineData("SecurityObjectComparisonReport/DisplayReport", "ObjectID={Obj}&ComparisonObjectID={Obj}", "Object A {T}|Group {T}")>
     <InlineData("RestrictedRightsReport/DisplayReport", "SearchID=0&FamilyID={Fam}&ProviderID={Prov}", "Fam{T}, Pat|Provider {T}")>
@@ -79,6 +79,7 @@ Public Class ReportsETests
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=3", "Program {T}|Kid{T}, Kim|$1,234.56")>
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=4", "Payee {T}|AP{T}|$1,234.56")>
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=6", "CN{T}|1234.5600")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=5", "Fam{T}, Pat|Kid{T}, Kim|$1,234.56|99-{T}")>
     <InlineData("RMRExceptionReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&RMRComparison=1", "Provider {T}|Kim Kid{T}|50.0000|11.2200")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=0", "Provider {T}|Room {T}|Kid{T}, Kim|Pat Fam{T}|Spring")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Kid{T}, Kim|2 Oak St , Town{T}, CA 95001")>
@@ -88,7 +89,7 @@ Public Class ReportsETests
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=5", "Kid{T}, Kim|{Fam}|P{T}")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=6", "Kid{T}, Kim|Room {T}|P{T}")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=7", "Kid{T}, Kim|Pat Fam{T}|{Kid}")>
-    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Pat Fam{T}|Moving {T}|Memo fam {T}|Yes")>
+    <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Pat Fam{T}|Moving E|Memo fam {T}|Yes")>
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=2", "Kim Kid{T}|Waiting {T}|Memo kid {T}|No")>
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=3", "Provider {T}|Review {T}|Memo prov {T}")>
     <InlineData("StatusNoteReport/DisplayReport", "RedFlag=2&DivisionID=1&FamilyID={Fam}&ChildID={Kid}&ProviderID={Prov}&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=4", "Provider {T}|Kid{T}, Kim|Pat Fam{T}|40.0000")>
@@ -108,10 +109,11 @@ Public Class ReportsETests
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=1", "Payee {T}|Kim Kid{T}|7001|$1,234.56")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=2", "Provider {T}|Kim Kid{T}|Program {T}|$1,234.56")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=3", "Provider {T}|Kim Kid{T}|Program {T}|7001")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=5", "1234.5600|321.0900|1992.1800")>
     <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
     <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|2345.6700|Provider {T}|Program {T}")>
     <InlineData("RosterReport/ExportReport", "ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1", "Provider {T}|Kid{T}, Kim")>
-    <InlineData("StatusNoteReport/ExportDisplayReport", "ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026", "Pat Fam{T}|Moving {T}")>
+    <InlineData("StatusNoteReport/ExportDisplayReport", "ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026", "Pat Fam{T}|Moving E")>
     <InlineData("Stage1InvoicingReport/DisplayAuthorizationErrorsReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Kid{T}, Kim|Other{T}, Pat|P1{T}")>
     <InlineData("Stage1InvoicingReport/DisplayNameDiscrepanciesReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Other{T}, Pat|Name differs|C{T}")>
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityOAReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "OA {T}|C{T}|Other{T}|P1{T}")>
@@ -131,7 +133,7 @@ Public Class ReportsETests
                           "ProviderRequestForDocumentationReport", "ReminderReport", "ReminderReport/Criteria/" & Fam, "SignInSheetReport",
                           "StaffSignInSheetReport", "TemplateReport", "VoucherFundingSourceReport/Criteria?calledForm=1",
                           "SSAMonthlyChildCareReport", "Stage1InvoicingReport",
-                          "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1", "SMSUtilityReport/Criteria/1"}
+                          "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1", "SMSUtilityReport/Criteria/1", "StatusNoteReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
     End Sub
@@ -145,7 +147,7 @@ Public Class ReportsETests
     <Fact>
     Public Sub RegionalMarketRateIsTheOneInForceOnTheDate()
         ' Rates of 1 July 2025 and 1 July 2026: on 1 January 2026 the first is in force, on 1 August 2026 the second.
-        Dim rate = "SELECT ""Rate"" FROM ""slkpRegionalMarketRate""(""criEffectiveDate"" => '{0}') WHERE ""AgeBracket"" = 'Toddler " & T & "'"
+        Dim rate = "SELECT ""Rate"" FROM ""slkpRegionalMarketRate""(""criEffectiveDate"" => '{0}') WHERE ""ProviderType"" = 'Center " & T & "'"
         Assert.Equal(11.22D, CDec(Sql(String.Format(rate, "2026-01-01"))))
         Assert.Equal(33.44D, CDec(Sql(String.Format(rate, "2026-08-01"))))
     End Sub
@@ -208,6 +210,18 @@ Public Class ReportsETests
         End Try
         AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
                          "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J238_NorrodexExportSummaryOfTheSystemOption()
+        Sql("UPDATE ""tblProgram"" SET ""GLNumber"" = 'GL" & T & "', ""CostCenter"" = 'CC" & T & "' WHERE ""ProgramName"" = 'Program " & T & "'")
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '21' WHERE ""OptionName"" = 'VoucherExportFormat'")
+        Try
+            AssertPdf(Report("/Reports/VoucherExportFileSummaryReport/DisplayReport", "DivisionID=1&StartDate=3/1/2026&StopDate=3/31/2026"),
+                      "Exported between 3/1/2026 and 3/31/2026|AP{T}|1234.5600|GL{T}|CC{T}|CN{T}|Payee {T}")
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'VoucherExportFormat'")
+        End Try
     End Sub
 
     <Fact>

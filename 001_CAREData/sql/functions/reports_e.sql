@@ -276,6 +276,24 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", c."LastName", c."FirstName", date_trunc('month', l."StartDate")
 $$;
 
+-- J238 (VoucherExportFormat Norrodex): the vouchers exported in the dates, every division, a line a voucher and program:
+-- the provider's AP account, the amount, the program's GL number and cost center, the control number as reference and
+-- the payee as header text. The posting keys are held by no table: they stay empty.
+CREATE OR REPLACE FUNCTION "srptVoucherExportFileSummary_Norrodex"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("Account" text, "Amount" numeric, "PostingKey" text, "GLNumber" text, "CostCenter" text, "VoucherDate" timestamp,
+               "PostingKey2" text, "Reference" text, "HeaderText" text, "VoucherNumber" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT p."ProviderAPID", sum(l."Total"), NULL::text, g."GLNumber", g."CostCenter", max(l."LedgerDate"), NULL::text, max(l."ControlNumber"),
+           "ppPayee"(l."PayFamily", max(l."FamilyID"), l."ProviderID"), l."VoucherID"
+    FROM "tblAPLedger" l
+    JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+    JOIN "tblProgram" g ON g."ProgramID" = l."ProgramID"
+    WHERE l."Exported" AND NOT l."Void"
+      AND ("criStartDate" IS NULL OR l."ExportDate" >= "criStartDate") AND ("criStopDate" IS NULL OR l."ExportDate" < "criStopDate" + interval '1 day')
+    GROUP BY p."ProviderAPID", g."GLNumber", g."CostCenter", l."PayFamily", l."ProviderID", l."VoucherID"
+    ORDER BY l."VoucherID", g."GLNumber"
+$$;
+
 -- J243: each child of a division (and program) scheduled in the month, with the payments projected from the schedule's
 -- rate (the full-time rate a month) and those paid for the month, by ledger date.
 CREATE OR REPLACE FUNCTION "srptAccrual"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -385,14 +403,7 @@ CREATE OR REPLACE FUNCTION "rpteVoucherHistory"("criReportDate" timestamp DEFAUL
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    WITH ap AS (
-        SELECT "LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "ProviderGarnishmentID", "StartDate",
-               "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID", "Void", "DirectDepositExport", "PayFamily", "CheckID"
-        FROM "tblAPLedger" WHERE coalesce("criDataSource", 1) <> 2
-        UNION ALL
-        SELECT "LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID", "ProviderGarnishmentID", "StartDate",
-               "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID", "Void", "DirectDepositExport", "PayFamily", "CheckID"
-        FROM "tarcAPLedger" WHERE "criDataSource" = 2),
+    WITH ap AS (SELECT * FROM "vppAPLedger" WHERE "DataSource" = CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END),
     r AS (
         SELECT a.*, pg."ProgramName", pt."PaymentType", rt."RateType", ct."CareTime", c."LastName" || ', ' || c."FirstName" AS child, p."ProviderName",
                ptp."ProviderType", p."TaxID", p."ProviderAPID", k."CheckNumber", f."PrimaryFirstName", f."PrimaryLastName",
