@@ -110,6 +110,7 @@ Public Class ReportsETests
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=2", "Provider {T}|Kim Kid{T}|Program {T}|$1,234.56")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=3", "Provider {T}|Kim Kid{T}|Program {T}|7001")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=5", "1234.5600|321.0900|1992.1800")>
+    <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=4", "CN{T}|1234.5600|1992.1800")>
     <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
     <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|2345.6700|Provider {T}|Program {T}")>
     <InlineData("RosterReport/ExportReport", "ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1", "Provider {T}|Kid{T}, Kim")>
@@ -225,6 +226,24 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub J241_VoucherAndCheckLayoutsOfTheSystemOptions()
+        Dim checks = "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"
+        For Each layout In {"VoucherReportFormat|0|2|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kim Kid{T}|P{T}|617.2800",
+                            "VoucherReportFormat|0|3|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kid{T}, Kim|New program {T}|-20.2500",
+                            "CheckFormat|1|2|PrintCheckReport|" & checks & "|Kim Kid{T}", "CheckFormat|1|3|PrintCheckReport|" & checks & "|Kim Kid{T}",
+                            "CheckFormat|1|4|PrintCheckReport|" & checks & "|Kim Kid{T}", "CheckFormat|1|5|PrintCheckReport|" & checks & "|Kim Kid{T}",
+                            "CheckFormat|1|6|PrintCheckReport|" & checks & "|Kim Kid{T}", "CheckFormat|1|7|PrintCheckReport|" & checks & "|Kim Kid{T}"}
+            Dim part = layout.Split("|"c)
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & part(2) & "' WHERE ""OptionName"" = '" & part(0) & "'")
+            Try
+                AssertPdf(Report("/Reports/VoucherReport/" & part(3), part(4)), String.Join("|", part.Skip(5)))
+            Finally
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & part(1) & "' WHERE ""OptionName"" = '" & part(0) & "'")
+            End Try
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J226_J230_ExportsHoldTheRows()
         Dim csv = Report("/Reports/SSAMonthlyChildCareReport/ExportReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&" &
                          "ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1&isExcelExport=1")
@@ -234,6 +253,17 @@ Public Class ReportsETests
             Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) c.Text).ToList()
             Assert.Contains("School " & T, cells)
             Assert.Contains("District " & T, cells)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub J242_WaivedFeeExportHoldsTheRows()
+        Site.GetPage("/Reports/WaivedFeeReport")
+        Dim form = "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026"
+        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/WaivedFeeReport/ExportReport", form)))
+            Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) c.Text).ToList()
+            Assert.Contains("Fam" & T & ", Pat", cells)
+            Assert.Contains("Kid" & T & ", Kim", cells)
         End Using
     End Sub
 

@@ -212,6 +212,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim pageBreakParameters As New List(Of SqlParameter)
             pageBreakParameters.Add(New SqlParameter("_ProviderPageBreak", GetCheckboxValue(form("ProviderPageBreak"))))
             pageBreakParameters.Add(New SqlParameter("_ControlNumberPageBreak", GetCheckboxValue(form("ControlNumberPageBreak"))))
+            pageBreakParameters.Add(New SqlParameter("_ShowCriteria", GetCheckboxValue(form("ShowCriteria"))))
 
             CriteriaData = form
             Parameters = criteriaParameters.ToArray

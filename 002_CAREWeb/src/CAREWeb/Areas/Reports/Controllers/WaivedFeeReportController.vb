@@ -132,8 +132,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Parameters.Add(New SqlParameter("@criStopDate", DefaultIfEmpty(FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value)))
 
             AdditionalParameters.Add(New SqlParameter("_ShowActiveChildren", True))
-            ' _ShowCriteria is not added here, unlike in DisplayReport.
             AdditionalParameters.Add(New SqlParameter("_ShowScheduleData", False))
+            AdditionalParameters.Add(New SqlParameter("_ShowCriteria", GetCheckboxValue(form("ShowCriteria"))))
 
             ' Set report name
             Report = New WaivedFeeReport()
