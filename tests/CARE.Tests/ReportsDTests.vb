@@ -188,7 +188,7 @@ Public Class ReportsDTests
     <InlineData("DisplayReport", "&ReportFormat=3", "Payee {T}|Kid{T}, Kim|Q{T}|60.0000")>
     <InlineData("DisplayReport", "&ReportFormat=5", "300.0000|1")>
     <InlineData("DisplayPreVoucherDuplicateReport", "", "Provider {T}|Kid{T}, Kim|7002|3/1/2026")>
-    <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|Missing department, Missing GL")>
+    <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|MISSING")>
     Public Sub J201_PreVoucherReportsOfTheQueue(action As String, format As String, texts As String)
         ' One payment of 5 units at 60 waits for March, which voucher 7002 pays already; its program has no GL data.
         AssertPdf(Report("/Reports/PreVoucherReport/" & action, "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &

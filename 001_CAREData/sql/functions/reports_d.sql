@@ -1008,7 +1008,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Queued payments the voucher export can't take: the provider has no APID, or the program no department, GL number
--- or cost center; each with what is missing.
+-- or cost center; each with what is missing (those columns read MISSING, as the TALREVAN layout marks them).
 CREATE OR REPLACE FUNCTION "spVoucherExport_PreVoucherError"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
     "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
     "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
@@ -1021,8 +1021,9 @@ RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "Provi
                "Department" text, "GLNumber" text, "CostCenter" text, "Error" text)
 LANGUAGE sql STABLE AS $$
     SELECT * FROM (
-        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", p."ProviderAPID", p."ProviderAPID" vc,
-               pr."Department", pr."GLNumber", pr."CostCenter",
+        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", coalesce(nullif(p."ProviderAPID", ''), 'MISSING'),
+               coalesce(nullif(p."ProviderAPID", ''), 'MISSING') vc, coalesce(nullif(pr."Department", ''), 'MISSING'),
+               coalesce(nullif(pr."GLNumber", ''), 'MISSING'), coalesce(nullif(pr."CostCenter", ''), 'MISSING'),
                concat_ws(', ', CASE WHEN coalesce(p."ProviderAPID", '') = '' THEN 'Missing provider APID' END,
                          CASE WHEN coalesce(pr."Department", '') = '' THEN 'Missing department' END,
                          CASE WHEN coalesce(pr."GLNumber", '') = '' THEN 'Missing GL number' END,
