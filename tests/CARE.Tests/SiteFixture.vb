@@ -4,6 +4,10 @@ Imports System.Net
 Imports System.Text
 Imports System.Text.RegularExpressions
 
+' One test collection at a time: starting the site builds the web project and loads the database functions, which the
+' other classes' tests read while it runs ("Method has zero rva", "cache lookup failed for function").
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' The started site that the screen tests share (PLAN.md "HTTP tests"): tools/start.sh runs once, the seeded
 ''' administrator signs in over HTTP behind the expired licence, and tools/stop.sh runs at the end.

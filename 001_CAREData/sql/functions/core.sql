@@ -63,7 +63,13 @@ BEGIN
         END LOOP;
         INSERT INTO "tsysNextID" ("Name", "LastID") VALUES ($1, highest) ON CONFLICT DO NOTHING;
     END IF;
-    UPDATE "tsysNextID" n SET "LastID" = n."LastID" + 1 WHERE n."Name" = $1 RETURNING n."LastID" INTO "ID";
+    -- The counter also goes past a row of the table keyed by that name that was given its key without it.
+    FOR col IN SELECT k.table_name, k.column_name FROM information_schema.key_column_usage k
+               JOIN information_schema.table_constraints t ON t.constraint_name = k.constraint_name AND t.table_schema = k.table_schema
+               WHERE k.table_schema = current_schema() AND k.column_name = $1 AND t.constraint_type = 'PRIMARY KEY' LOOP
+        EXECUTE format('SELECT greatest($1, max(%I)) FROM %I', col.column_name, col.table_name) INTO highest USING highest;
+    END LOOP;
+    UPDATE "tsysNextID" n SET "LastID" = greatest(n."LastID", highest) + 1 WHERE n."Name" = $1 RETURNING n."LastID" INTO "ID";
 END
 $$;
 
