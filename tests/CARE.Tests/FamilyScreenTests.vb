@@ -153,8 +153,8 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
     End Sub
 
-    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, and its
-    ''' reason-for-action form (ZENROVEX approval) shown and saved.</summary>
+    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, its
+    ''' reason-for-action form (ZENROVEX approval) shown and saved, and the copy deleted (an audit log row).</summary>
     <Fact>
     Public Sub NoticeIsCreatedCopiedAndItsActionFormSaved()
         Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
@@ -177,9 +177,12 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
                   "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
         Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
+        Site.Post("/CaseManagement/FamilyNOA/Delete?familyID=" & id & "&ID=" & copyID)
+        Assert.Equal(1, Regex.Matches(Site.GetPage("/CaseManagement/Family/NOA/" & id), Regex.Escape(text)).Count)
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
-    ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required documents; its
+    ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required and ST1-10A documents; its
     ''' request for documentation leaves a reminder and a case note naming them; a VALSATRO ST112 form keeps each child's
     ''' days and hours of care; the hours text copies the child's schedule memo; templates of its type and action are offered.</summary>
     <Fact>
@@ -208,6 +211,10 @@ Public Class FamilyScreenTests
         Next
         Assert.Equal("2025-03-15 Request for documentation: " & document, Sql("SELECT ""DueDate""::date || ' ' || ""Description"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
         Assert.Contains(document & ", due 03/15/2025", Site.GetPage("/CaseManagement/Family/CaseNotes/" & id))
+        Dim other = Sql("INSERT INTO ""tlkpParticipantOtherDocuments_ST110A"" (""ParticipantOtherDocumentsCode"", ""ParticipantOtherDocuments"") VALUES ('PO', '" & document & "') RETURNING ""ParticipantOtherDocumentsID""").ToString()
+        Dim viewURL = Regex.Match(Site.GetPage(noaPath & "ParticipantDocumentSelector" & keys), "name=""ViewURL"" value=""([^""]+)""").Groups(1).Value
+        Site.Post(noaPath & "Update_DALLAFEN_TALREVAN_ST110A_Documents" & keys & "&docType=1", "ViewURL", viewURL, "assigned_documents", other)
+        Assert.Contains("value=""" & other & """ checked=""checked"" /> " & document, Site.GetPage(noaPath & "ParticipantDocumentSelector" & keys))
 
         Dim form = Site.GetPage(noaPath & "DisplayActionForm?selectedNOATypeID=2&selectedAction=InitialApproval&DALLAFENFormatID=11&ZENROVEXFormatID=0&parentID=" & id & "&familyNOAID=" & noa & "&EffectiveDate=03/15/2025")
         Dim line = Regex.Match(form, "name=""(DaysOfCare_\d+)""").Groups(1).Value
@@ -316,6 +323,9 @@ Public Class FamilyScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Family/PaymentPlan/" & id)
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
+        Dim plan = Sql("SELECT ""PaymentPlanID"" FROM ""tblFamilyPaymentPlan"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyPaymentPlan/Delete/" & plan & "?parentId=" & id))
+        Assert.Equal(100D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND NOT ""Void""")))
     End Sub
 
     ''' <summary>Certification and eligibility dates: a certification that stops before it starts is refused, and so is
@@ -622,6 +632,9 @@ Public Class FamilyScreenTests
         Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
         Assert.Contains("from provider", Site.GetPage(search & "provider,"))
+        Dim message = "Please call " & TestData.UniqueText()
+        Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", message, "SendMessage", "true")
+        Assert.Equal(message, Sql("SELECT ""Message"" FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = " & id))
     End Sub
 
     ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>
