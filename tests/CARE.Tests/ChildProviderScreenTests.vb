@@ -113,7 +113,8 @@ Public Class ChildProviderScreenTests
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
-        Dim rateTypeID, regularID, providerTypeID As Integer
+        Dim rateTypeID, regularID, providerTypeID, descriptionID, careTimeID As Integer
+        Dim bracketID As Byte
         Using db As New CAREEntities
             Dim rateType As New RateType With {.Name = "Weekly " & TestData.UniqueText()}
             Dim description As New RMRDescription With {.Name = "County " & TestData.UniqueText()}
@@ -131,6 +132,9 @@ Public Class ChildProviderScreenTests
                 .ProviderTypeID = providerTypeID, .AgeBracketID = bracket.ID, .CareTimeID = careTime.ID, .RateTypeID = rateType.ID, .Rate = 250})
             db.SaveChanges()
             rateTypeID = rateType.ID
+            descriptionID = description.ID
+            bracketID = bracket.ID
+            careTimeID = careTime.ID
             ' The schedule code names the regular payment type by its code, 01: made here where the database lacks it.
             Dim regular = db.PaymentTypes.FirstOrDefault(Function(t) t.Code = "01")
             If regular Is Nothing Then
@@ -141,30 +145,42 @@ Public Class ChildProviderScreenTests
             regularID = regular.ID
         End Using
 
-        Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
-        Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
-        ' The child has no program: the row's form still opens (the schedule's program is then 0).
-        Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
-        Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
-                  "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
-        ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
-        Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
-        Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
-        Using db As New CAREEntities
-            Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)
-        End Using
+        Try
+            Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
+            Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
+            ' The child has no program: the row's form still opens (the schedule's program is then 0).
+            Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
+            Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
+                      "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+            ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
+            Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
+            Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
+            Using db As New CAREEntities
+                Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)
+            End Using
 
-        Dim rmr = Site.GetPage("/CaseManagement/Schedule/ValidateRMRBySchedule?ScheduleId=" & scheduleID & "&ChildID=" & childID & "&ProviderID=" & providerID &
-                               "&ProviderTypeID=" & providerTypeID & "&StartDate=01/01/2027&StopDate=06/30/2027&UseCurrentDate=false")
-        Assert.Contains("rate of $300.00 is above the RMR of $250.00.", rmr)
+            Dim rmr = Site.GetPage("/CaseManagement/Schedule/ValidateRMRBySchedule?ScheduleId=" & scheduleID & "&ChildID=" & childID & "&ProviderID=" & providerID &
+                                   "&ProviderTypeID=" & providerTypeID & "&StartDate=01/01/2027&StopDate=06/30/2027&UseCurrentDate=false")
+            Assert.Contains("rate of $300.00 is above the RMR of $250.00.", rmr)
 
-        Dim hours = "/CaseManagement/Schedule/ValidateProviderHours?scheduleID=" & scheduleID
-        Assert.Contains("Regular Monday 8:00 AM - 5:00 PM: Provider does not offer care", Site.GetPage(hours))
-        Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursMonday", "True", "HoursTuesday", "True",
-                  "HoursFrom", "01/01/1900 07:00", "HoursTo", "01/01/1900 18:00")
-        Assert.Contains("""isValid"":true", Site.GetPage(hours))
-        Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
-        Assert.Contains("""isValid"":false", Site.GetPage(hours))
+            Dim hours = "/CaseManagement/Schedule/ValidateProviderHours?scheduleID=" & scheduleID
+            Assert.Contains("Regular Monday 8:00 AM - 5:00 PM: Provider does not offer care", Site.GetPage(hours))
+            Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursMonday", "True", "HoursTuesday", "True",
+                      "HoursFrom", "01/01/1900 07:00", "HoursTo", "01/01/1900 18:00")
+            Assert.Contains("""isValid"":true", Site.GetPage(hours))
+            Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
+            Assert.Contains("""isValid"":false", Site.GetPage(hours))
+        Finally
+            ' The age bracket and care time are the whole agency's (others may not overlap them): removed with their rate.
+            Using db As New CAREEntities
+                For Each market In db.RegionalMarketRates.Where(Function(r) r.RMRDescriptionID = descriptionID).ToList()
+                    db.RegionalMarketRates.DeleteObject(market)
+                Next
+                db.AgeBrackets.DeleteObject(db.AgeBrackets.Single(Function(b) b.ID = bracketID))
+                db.CareTimes.DeleteObject(db.CareTimes.Single(Function(c) c.ID = careTimeID))
+                db.SaveChanges()
+            End Using
+        End Try
     End Sub
 
     ''' <summary>

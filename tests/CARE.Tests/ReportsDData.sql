@@ -15,7 +15,7 @@ DECLARE
 BEGIN
     INSERT INTO "tlkpproviderNoteType" ("providerNoteType", "providerNoteTypeCode", "Message") VALUES ('Call __T__', 'C', false) RETURNING "providerNoteTypeID" INTO id;
     INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "EntryUserID", "EntryDate", "ProviderNoteTypeID", "Viewed")
-    VALUES ((SELECT coalesce(max("ProviderLogID"), 0) + 1 FROM "tlnkProviderLog"), prov, '2026-02-10', 'Note __T__', 1, '2026-02-10', id, false);
+    VALUES ("spGetNextID"('ProviderLogID'), prov, '2026-02-10', 'Note __T__', 1, '2026-02-10', id, false);
     INSERT INTO "tlkpProviderNonOperationalDayType" ("ProviderNonOperationalDayType") VALUES ('Holiday __T__') RETURNING "ProviderNonOperationalDayTypeID" INTO id;
     INSERT INTO "tlnkProviderNonOperationalDays" ("ProviderID", "NonOperationalDate", "NonOperationalPay", "Description", "ProviderNonOperationalDayTypeID")
     VALUES (prov, '2026-02-16', true, 'Closed __T__', id), (prov, '2026-05-25', false, 'Memorial __T__', id);

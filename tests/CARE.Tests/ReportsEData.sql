@@ -78,10 +78,10 @@ BEGIN
     INSERT INTO "tlnkFamilyStatus" ("FamilyID", "StatusID", "StatusStartDate", "StatusMemo") VALUES (fam, rt, '2026-02-01', 'Memo fam __T__');
     INSERT INTO "tlkpChildStatus" ("ChildStatus", "ChildStatusRedFlag", "ChildStatusInactive") VALUES ('Waiting __T__', false, false) RETURNING "ChildStatusID" INTO rt;
     INSERT INTO "tlnkChildStatus" ("ChildStatusID", "ChildID", "StatusID", "StatusStartDate", "StatusMemo")
-        SELECT coalesce(max("ChildStatusID"), 0) + 1, kid, rt, '2026-02-01', 'Memo kid __T__' FROM "tlnkChildStatus";
+        VALUES ("spGetNextID"('ChildStatusID'), kid, rt, '2026-02-01', 'Memo kid __T__');
     INSERT INTO "tlkpProviderStatus" ("ProviderStatus", "ProviderStatusRedFlag", "ProviderStatusInactive") VALUES ('Review __T__', false, false) RETURNING "ProviderStatusID" INTO rt;
     INSERT INTO "tlnkProviderStatus" ("ProviderStatusID", "ProviderID", "StatusID", "StatusStartDate", "StatusMemo")
-        SELECT coalesce(max("ProviderStatusID"), 0) + 1, prov, rt, '2026-02-01', 'Memo prov __T__' FROM "tlnkProviderStatus";
+        VALUES ("spGetNextID"('ProviderStatusID'), prov, rt, '2026-02-01', 'Memo prov __T__');
     INSERT INTO "tlnkProviderRequestDocumentation" ("ProviderID", "CreationDate", "EffectiveDate", "Notes", "PrintAddress", "UserID")
         VALUES (prov, '2026-02-01', '2026-02-15', 'Request __T__', 1, 1) RETURNING "ProviderRequestDocumentationID" INTO rt;
     INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocument") VALUES ('License __T__') RETURNING "ProviderRequiredDocumentID" INTO ct;

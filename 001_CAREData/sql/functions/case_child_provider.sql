@@ -398,7 +398,8 @@ LANGUAGE sql AS $$
 $$;
 
 -- ScheduleDetailTempRepository.MoveFromTemp (Save changes): the working copy written back; rows removed from it are
--- deleted, changed ones updated, new ones added, and each row's days replaced by the copy's.
+-- deleted, changed ones updated, new ones added, and each row's days replaced by the copy's. (A new row names itself as
+-- its source: only a source among this schedule's rows is one to update.)
 CREATE OR REPLACE FUNCTION "spTransferScheduleFromTemp"("criScheduleID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
 RETURNS void
 LANGUAGE plpgsql AS $$
@@ -410,14 +411,15 @@ BEGIN
     DELETE FROM "tblScheduleDetail" d WHERE d."ScheduleID" = "criScheduleID"
         AND NOT EXISTS (SELECT 1 FROM "tmpScheduleDetail" x WHERE x."ScheduleID" = "criScheduleID" AND x."SourceScheduleDetailID" = d."ScheduleDetailID");
     FOR t IN SELECT * FROM "tmpScheduleDetail" x WHERE x."ScheduleID" = "criScheduleID" ORDER BY x."ScheduleDetailID" LOOP
-        IF t."SourceScheduleDetailID" IS NOT NULL AND EXISTS (SELECT 1 FROM "tblScheduleDetail" d WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID") THEN
+        IF t."SourceScheduleDetailID" IS NOT NULL AND EXISTS (SELECT 1 FROM "tblScheduleDetail" d
+                                                            WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID" AND d."ScheduleID" = "criScheduleID") THEN
             UPDATE "tblScheduleDetail" d SET "PaymentTypeID" = t."PaymentTypeID", "Variable" = t."Variable", "StartTime" = t."StartTime",
                 "StopTime" = t."StopTime", "Hours" = t."Hours", "WeeklyHours" = t."WeeklyHours", "Evening" = t."Evening", "Weekend" = t."Weekend",
                 "RateTypeID" = t."RateTypeID", "FullTimeRate" = t."FullTimeRate", "PartTimeRate" = t."PartTimeRate", "FullTimeCoPay" = t."FullTimeCoPay",
                 "PartTimeCoPay" = t."PartTimeCoPay", "FullFeeRate" = t."FullFeeRate", "RateBookDetailID" = t."RateBookDetailID",
                 "FullFeeRateBookDetailID" = t."FullFeeRateBookDetailID", "ProgramID" = t."ProgramID", "Breakfast" = t."Breakfast",
                 "Lunch" = t."Lunch", "Snack" = t."Snack", "Dinner" = t."Dinner", "FixedFee" = t."FixedFee"
-            WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID";
+            WHERE d."ScheduleDetailID" = t."SourceScheduleDetailID" AND d."ScheduleID" = "criScheduleID";
             newid := t."SourceScheduleDetailID";
         ELSE
             INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours", "Evening",
