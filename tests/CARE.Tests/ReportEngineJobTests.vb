@@ -45,10 +45,13 @@ Public Class ReportEngineJobTests
         Assert.Contains("(Pat Fam" & T & ") Tj", byProgram)
     End Sub
 
-    ' The month labels are fields that ReportStart fills before DataInitialize adds them.
+    ' The month labels are fields that ReportStart fills before DataInitialize adds them. The family is in a division of
+    ' its own, so the Stage 3 payments are its own.
     <Fact>
     Public Sub J115_CalWORKsCaseload()
-        Dim file = Report("/Reports/CalWORKsCaseloadReport/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2")
+        Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
+        Dim file = Report("/Reports/CalWORKsCaseloadReport/DisplayReport", "DivisionID", div.ToString(), "Year", "2026", "Month", "2")
         For Each label In {"February", "Feb 26", "Jan 28", "Sept", "1234.5600"}
             Assert.Contains("(" & label & ") Tj", file)
         Next
