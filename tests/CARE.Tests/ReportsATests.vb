@@ -164,10 +164,10 @@ Public Class ReportsATests
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/02/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
         Dim before = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'")
         Try
-            ' LanneNia, Beanstalk, Lordavel (a row a sheet), TALREVAN's bridge sheet, daily by classroom, weekly by classroom.
-            For Each layout In {"8", "17", "10", "2", "13", "40"}
-                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '" & layout & "')")
-                Dim file = Report("/Reports/AttendanceSheetReport/DisplayReport", criteria.Concat({"TALREVANFormat", "57"}).ToArray())
+            ' LanneNia, Beanstalk, Lordavel (a row a sheet), TALREVAN's daily signature and bridge sheets, daily and weekly by classroom.
+            For Each layout In {"8 2", "17 2", "10 2", "2 2", "2 57", "13 2", "40 2"}
+                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '" & layout.Split(" "c)(0) & "')")
+                Dim file = Report("/Reports/AttendanceSheetReport/DisplayReport", criteria.Concat({"TALREVANFormat", layout.Split(" "c)(1)}).ToArray())
                 Assert.True(file.StartsWith("%PDF") AndAlso file.Contains("Kid" & T), "format " & layout & ": " & file.Substring(0, Math.Min(file.Length, 400)))
             Next
             ' QUADELIO's text export: each sheet's values a line each, upper case, a form feed after each of the two sheets.
