@@ -1942,7 +1942,7 @@ RETURNS TABLE ("RateBook" boolean, "Dinner" boolean, "SeverelyHandicapped" boole
                integer, "BirthDate" timestamp, "FamilyID" integer, "StartDate" timestamp, "StopDate" timestamp, "FullTimeFee" numeric,
                "PartTimeFee" numeric, "Barcode" text, "AgencyPhone" text, "Extension" text, "ParentName" text, "ProviderAddress1" text,
                "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Image" bytea, "FamilyFeeType"
-               smallint, "ProviderPayeeLabelSpanish" text, "FaxNumber" text)
+               smallint, "ProviderPayeeLabelSpanish" text, "FaxNumber" text, "ChildName" text)
 LANGUAGE sql STABLE AS $$
     SELECT x."RateBook", x."Dinner", x."SeverelyHandicapped", x."Evening", x."Saturday", x."Variable", x."RateType", x."StartTime",
            x."StopTime", x."Hours", x."WeeklyHours", x."FullTimeRate", x."PartTimeRate", x."FullTimeCoPay", x."PartTimeCoPay",
@@ -1953,7 +1953,7 @@ LANGUAGE sql STABLE AS $$
            x."PayActual", x."PaidByParent", x."SiblingDiscount", x."ScheduleID", x."ParentAddress", x."ChildID", x."BirthDate",
            x."FamilyID", x."StartDate", x."StopDate", x."FullTimeFee", x."PartTimeFee", x."Barcode", x."AgencyPhone", x."Extension",
            x."ParentName", x."ProviderAddress1", x."ProviderAddress2", x."ProviderCity", x."ProviderState", x."ProviderZipCode", x."Image",
-           x."FamilyFeeType", x."ProviderPayeeLabelSpanish", a."FaxNumber"
+           x."FamilyFeeType", x."ProviderPayeeLabelSpanish", a."FaxNumber", x."ChildName"
     FROM "srptCertificate_Default"("criCertificateID") x LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
 $$;
 
@@ -2007,7 +2007,8 @@ $$;
 -- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT NULL,
-    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL)
+    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criSortOption" double precision DEFAULT NULL)
 RETURNS TABLE ("RegularPayActualEnrolled" text, "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp,
                "RegularHours" numeric, "RegularRateType" text, "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric,
                "RegularVariable" boolean, "VacationWeekDay" text, "VacationStartTime" timestamp, "VacationStopTime" timestamp,
