@@ -121,11 +121,11 @@ BEGIN
         "PrintAddress", "InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange", "DelinquentFee",
         "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "TypeOfChangeHours", "TypeOfChangeRate", "TypeOfChangeLeaveOfAbsence",
         "TypeOfChangeOther", "Given", "CertifiedMail", "Mailed", "OtherDistribution", "OtherChildCareReceipts", "ExcludePrivateScheduleHours",
-        "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms", "OtherJustification", "Printed", "SpecialistID", "TrackingNumber")
+        "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms", "OtherJustification", "Printed", "SpecialistID", "TrackingNumber", "GiveDate")
     SELECT (SELECT coalesce(max("FamilyNOAID"), 0) FROM "tlnkFamilyNOA") + i, fam, false, '2026-02-20', '2026-03-01', '2026-03-20',
         'Approved __T__', 'Letter __T__', (ARRAY[1, 6])[i], 1, true, false, false, false, false, false, false, false, false, false, false, false, false,
         false, false, false, false, false, false, true, false, false, false, false, false, false, false, false, false, false,
-        (SELECT max("SpecialistID") FROM "tlkpSpecialist"), 'NOA__T__'
+        (SELECT max("SpecialistID") FROM "tlkpSpecialist"), 'NOA__T__', '2026-02-21'
     FROM generate_series(1, 2) i;
     INSERT INTO "tlnkFamilyNOAChildSchedule" ("FamilyNOAID", "ScheduleID") SELECT max("FamilyNOAID") - 1, sch FROM "tlnkFamilyNOA";
 END $$;

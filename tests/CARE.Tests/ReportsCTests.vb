@@ -350,4 +350,36 @@ Public Class ReportsCTests
         Assert.Equal("0,1,1,0", Sql("SELECT concat_ws(',', ""_730"", ""_800"", ""_1530"", ""_1600"") FROM ""srptHourlyChildCount_SelvaVex_Summary""(1, " & Prov &
                      ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
     End Sub
+    <Fact>
+    Public Sub J160_NoticeLayoutsByTypeAndOption()
+        Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        ' The DALLAFEN default determination (ST110) prints the form's own fields, kept in its table.
+        Sql("INSERT INTO ""tlnkFamilyNOA_DALLAFEN_Default_ST110"" (""FamilyNOAID"", ""EnclosedCalWORKsAgreement"", ""RequestReffered"", ""RequestHandlerName"", " &
+            """RequestAdditionInformation"") VALUES (" & noa & ", false, true, 'Handler " & T & "', false)")
+        Dim flags = {"InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange", "DelinquentFee", "Referral",
+                     "Ineligibility", "ReqRcpt", "ReqChange", "Checklist"}
+        ' Notice type, the option that picks its layout, the option's value, the flag the notice carries.
+        Dim cases As New List(Of String())
+        For Each f In {"7", "2", "1", "6"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", f, "InitialApproval"}) : Next
+        For Each f In {"InitialApproval", "Change", "DelinquentFee", "Denied", "Recertification", "Terminated"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", "10", f}) : Next
+        For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "ReqRcpt", "ReqChange", "Checklist", "PaymentChange", "Referral", "Ineligibility"}
+            cases.Add({"2", "FamilyNOAFormatDALLAFEN", "8", f})
+        Next
+        For Each d In {"9", "5"}
+            For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "Determination", "PaymentChange", "Referral", "Ineligibility"}
+                cases.Add({"2", "FamilyNOAFormatDALLAFEN", d, f})
+            Next
+        Next
+        cases.AddRange({({"2", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"2", "FamilyNOAFormatDALLAFEN", "3", "Change"}),
+                        ({"3", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "9", "InitialApproval"}),
+                        ({"4", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}),
+                        ({"5", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"})})
+        For Each c In cases
+            Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = " & c(0) & ", " & String.Join(", ", flags.Select(Function(f) """" & f & """ = " & (f = c(3)).ToString())) &
+                " WHERE ""FamilyNOAID"" = " & noa)
+            Dim file = WithOption(c(1), c(2), Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()))
+            Assert.True(file.StartsWith("%PDF"), String.Join(" ", c) & ": " & file.Substring(0, Math.Min(300, file.Length)))
+            If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
+        Next
+    End Sub
 End Class

@@ -1754,3 +1754,289 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblARLedger" l ON cr."CashReceiptID" IS NULL AND l."LedgerID" = r."CashReceiptID"
     LEFT JOIN "tblProvider" pv ON pv."ProviderID" = coalesce(cr."ProviderID", l."ProviderID")
 $$;
+
+-- The other notice of action layouts (J160; the notice's type and the options FamilyNOAFormatZENROVEX /
+-- FamilyNOAFormatDALLAFEN pick one): one row of the notice with its family (and family's columns), the notice's
+-- and the family's specialists, the agency's addresses (letterhead, hearings, legal aid), its children, the fields
+-- of the default layout and letter, and the form's own fields kept in its table (tlnkFamilyNOA_<form>, e.g.
+-- srptFamilyNOA_ST110 reads tlnkFamilyNOA_DALLAFEN_Default_ST110). db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcFamilyNOARow" CASCADE;
+CREATE TYPE "rptcFamilyNOARow" AS ("CertStartDate" timestamp, "EffectiveDate" timestamp, "OtherDistributionDesc" text, "TrackingNumber" text,
+    "GiveDate" timestamp, "FamilyName" text, "SecondaryName" text, "StreetAddress" text, "CityState" text, "ZipCode" text, "PrimaryHomePhone" text,
+    "AppealDate1" timestamp, "AppealDate2" timestamp, "InitialApproval" boolean, "Denied" boolean, "Change" boolean, "Terminated" boolean,
+    "DelinquentFee" boolean, "Given" boolean, "Mailed" boolean, "OtherDistribution" boolean, "HoursText" text, "FamilyID" integer, "PartTimeFee"
+    numeric, "FullTimeFee" numeric, "FeeRateTypeSpanish" text, "EligibleCPS" boolean, "EligibleCurrentAid" boolean, "EligibleRisk" boolean,
+    "EligibleIncome" boolean, "EligibleHomeless" boolean, "NeedCPS" boolean, "NeedRisk" boolean, "NeedHousing" boolean, "NeedTraining" boolean,
+    "NeedEmployment" boolean, "NeedIncapacitated" boolean, "NOAText" text, "AgencyName" text, "Specialist" text, "AgencyStreetAddress" text,
+    "AgencyCityState" text, "SpecialistPhone" text, "SpecialistExtension" text, "CertifiedMail" boolean, "FamilyFeeType" text, "FeeRateType" text,
+    "City" text, "ProgramType" text, "NOADate" timestamp, "AgencyCityStateZip" text, "SpecialistName" text, "AgencyPhone" text, "AgencyExtension"
+    text, "Determination" boolean, "Recertification" boolean, "RecertDate" timestamp, "ReviewDate" timestamp, "NeedEffectiveDate" timestamp,
+    "EligibilityEffectiveDate" timestamp, "Title5" boolean, "Title22" boolean, "EducationCode" boolean, "BoardPolicy" boolean, "FundingTerms" boolean,
+    "OtherJustification" boolean, "AppealsContact" text, "AppealsContactExtension" text, "OtherText" text, "OtherEffectiveDate" timestamp,
+    "HoursEffectiveDate" timestamp, "OtherChildCareReceipts" boolean, "FamFeesEffectiveDate" timestamp, "State" text, "ActionJustification" text,
+    "HearingAgencyStreetAddress" text, "AppealsContactInfo" text, "HearingAgencyStreetAddress_ZALDEMEX" text, "AppealsContactPhone_ZALDEMEX" text,
+    "StateDepartment_ZALDEMEX" text, "StateDepartmentDivision_ZALDEMEX" text, "AppealsFax_ZALDEMEX" text, "AppealsEmail_ZALDEMEX" text, "Image" text,
+    "HearingAgencyCityState" text, "HearingAgencyZip" text, "AppealsContactPhone" text, "HearingAgencyCityState_ZALDEMEX" text,
+    "HearingAgencyZip_ZALDEMEX" text, "AppealsContact_ZALDEMEX" text, "FamilyNOAID" integer, "HearingAgencyName" text, "HourlyFee" numeric,
+    "ProviderName" text, "AppealDate" timestamp, "TerminationDate" timestamp, "ChildName1" text, "DOB1" timestamp, "ChildName5" text, "DOB5"
+    timestamp, "ChildName2" text, "DOB2" timestamp, "ChildName6" text, "DOB6" timestamp, "ChildName3" text, "DOB3" timestamp, "ChildName7" text,
+    "DOB7" timestamp, "ChildName4" text, "DOB4" timestamp, "ChildName8" text, "DOB8" timestamp, "Programs" text,
+    "NotEligibleEligibilityDocumentsNotProvided" boolean, "NotEligibleNeedStatusDocumentsNotProvided" boolean, "NotEligibleNotDocumentsProvided"
+    boolean, "NotEligibleFailedComplyingContractorDelinquentFee" boolean, "NotEligibleFailedReportingFamilyCircumstances" boolean,
+    "NotEligibleEligibilityNeedStatusNotVerified" boolean, "NotEligibleFailedComplyingContractorWrittenPolicies" boolean, "NotEligibleAge" boolean,
+    "NotEligibleFailedComplyingRecertificationRequirements" boolean, "NotEligibleOther" boolean, "AppealsFax" text, "AppealsEmail" text,
+    "HearingAgencyCityStateZip_ZALDEMEX" text, "AgencyZip" text, "AgencyFeesPolicySpanish" text, "PreviousNeedStatus" text,
+    "RecertificationEffectiveDate" timestamp, "CurrentNeedStatus" text, "PreviousEligibility" text, "CurrentEligibility" text, "CurrentFamilySize"
+    integer, "CurrentFamilyIncome" numeric, "PreviousFamilySize" integer, "PreviousFamilyIncome" numeric, "PreviousRate" text, "CurrentRate" text,
+    "FamilyFeeEffectiveDate" timestamp, "ScheduleChanged" boolean, "ScheduleNotChanged" boolean, "NeedStatusChanged" boolean, "EligibilityChanged"
+    boolean, "FamilySizeChanged" boolean, "FamilyIncomeChanged" boolean, "FamilyFeeRateChanged" boolean, "AgencyFeesPolicy" text, "ApplicationDate"
+    timestamp, "FamilyFeeRate" text, "DelinqFeesPolicySpanish" text, "DelinquencyNotice" integer, "TotalAmountUnpaid" numeric, "DelinquencyPeriod"
+    text, "DelinqFeesPolicy" text, "ChangeEffectiveDate" timestamp, "LimitedServiceStartDate" timestamp, "LimitedServiceStopDate" timestamp,
+    "ScheduleEffectiveDate" timestamp, "ChildScheduleAttached" boolean, "ApprovedLimitedTermServices" boolean, "Other" boolean, "EligibleOther"
+    boolean, "NeedOther" boolean, "FamilyFee" text, "CaliforniaStatePreschoolDate" timestamp, "AlternativePaymentDate" timestamp, "CalWORKsStage3Date"
+    timestamp, "GeneralChildCareDate" timestamp, "CalWORKsStage2Date" timestamp, "OtherApproval" integer, "FamilySize" text, "FamilyIncome" numeric,
+    "FirstFamilyPayment" numeric, "CaliforniaStatePreschool" boolean, "AlternativePayment" boolean, "CalWORKsStage3" boolean, "GeneralChildCare"
+    boolean, "CalWORKsStage2" boolean, "LogoFile" text, "FamilyNameCaseNumber" text, "BodyText1" text, "BodyText3" text, "Phone" text, "CaseNumber"
+    text, "DueDate" timestamp, "LicContact1" text, "LicContact2" text, "Title" text, "CounterID" integer, "PhoneNumber" text, "ContactName" text,
+    "VacancyDate" timestamp, "Primaryfirstname" text, "PrimaryMiddlename" text, "PrimaryLastname" text, "PID" text, "Address1" text, "Address2" text,
+    "FirstName" text, "LastName" text, "HearingAddress1" text, "HearingAddress2" text, "LocalLegalAidAddress1" text, "LocalLegalAidAddress2" text,
+    "GroupCounter" text, "StartDate" timestamp, "EndDate" timestamp, "RateOld" text, "RateTypeOld" text, "PaymentMethodOld" text, "PaymentMethodNew"
+    text, "RateNew" text, "RateTypeNew" text, "OtherDescription" text, "StopDate" timestamp, "ProviderNameNew" text, "X1" text, "Rate1" numeric,
+    "ProviderName1" text, "ProviderStreetAddress1" text, "ProviderCityState1" text, "ProviderZipCode1" text, "RateType1" text, "ProviderTypeCode1"
+    text, "X2" text, "Days1" text, "Weeks1" text, "Months1" text, "LicensedCenter2" text, "LicenseExempt2" text, "LicensedFamilyChildCare2" text,
+    "Hours3" numeric, "Days3" text, "Weeks3" text, "Months3" text, "LicensedCenter3" text, "LicenseExempt3" text, "LicensedFamilyChildCare3" text,
+    "ChangePaymentAmount" boolean, "ChangeCalWORKsPaymentMethod" boolean, "ChangeProvider" boolean, "ChangeRequested" boolean, "ChangedPaymentLimits"
+    boolean, "HoursChanged" boolean, "RateChanged" boolean, "ProviderChanged" boolean, "AgeChanged" boolean, "Rate2" numeric, "ProviderName2" text,
+    "ProviderStreetAddress2" text, "ProviderCityState2" text, "ProviderZipCode2" text, "RateType2" text, "ProviderTypeCode2" text, "X3" text, "Rate3"
+    numeric, "ProviderName3" text, "ProviderStreetAddress3" text, "ProviderCityState3" text, "ProviderZipCode3" text, "RateType3" text,
+    "ProviderTypeCode3" text, "NOAText2" text, "Months2" text, "Weeks2" text, "Days2" text, "Hours2" numeric, "LicenseExempt1" text, "LicensedCenter1"
+    text, "LicensedFamilyChildCare1" text, "Hours1" numeric, "LocalLegalAidCity" text, "LocalLegalAidState" text, "LocalLegalAidZipCode" text,
+    "HearingCity" text, "HearingState" text, "HearingZipCode" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "CaseName" text,
+    "GainCoordinatorName" text, "CheckStubPayPeriod" text, "SchoolChildren" text, "Notice" text, "ParticipantOtherDocuments" text,
+    "ApplicationAcknowledgement" boolean, "ExtensionReauthorizationChange" boolean, "MissingDocsCasePending" boolean, "ParticipantCalWORKs" boolean,
+    "FamilySizeIncome" boolean, "CheckStub" boolean, "EmploymentVerification" boolean, "SchoolTrackCalendar" boolean, "WTWVerification" boolean,
+    "TrainingVerification" boolean, "SelfEmploymentIncome" boolean, "ParticipantOther" boolean, "InHomeCare" boolean, "NoProviderSpecialistExtension"
+    text, "SpecialistExtension2" text, "SpecialistTitle2" text, "NoProviderSpecialistName" text, "SpecialistName2" text, "ProviderOtherDocuments"
+    text, "NoProvider" boolean, "SelectedProvider" boolean, "ProviderCalWORKs" boolean, "ProviderRateSheet" boolean, "CareLicense" boolean,
+    "ProofOfAge" boolean, "SocialSecurityCard" boolean, "W9Form" boolean, "HealthSafetyCert" boolean, "Exempt" boolean, "ProviderOther" boolean,
+    "TrustlineRegistry" boolean, "GainCoordinatorPhoneNo" text, "NoProviderSpecialistPhone" text, "SpecialistPhone2" text, "AgencyPhoneNumber" text,
+    "SpecialistTitle" text, "EffectiveDateDisplay" text, "ForwardedDate" timestamp, "ForwardedAgency" text, "OverAgeLimitChildName" text,
+    "OverAgeLimitChildAge" numeric, "NoInformationDescription" text, "County" text, "WelfareToWorkSanctioned" boolean, "WelfareToWorkNonCompliance"
+    boolean, "CalWORKsEnded" boolean, "NoInformation" boolean, "Moved" boolean, "StopPayment" boolean, "OverAgeLimit" boolean, "RequestAnotherAgency"
+    boolean, "NOAText3" text, "TrustlineProvider" text, "ChildCareHours1" numeric, "ChildCareHours2" numeric, "ChildCareHours3" numeric,
+    "OtherRateDescription1" text, "OtherRateDescription2" text, "OtherRateDescription3" text, "ActiveChildren" boolean, "TrustlineRegistered" boolean,
+    "LessThan30Days" boolean, "Children" boolean, "WelfareToWorkNotApproved" boolean, "NoCooperationCalWORKs" boolean, "NoSpecialNeeds" boolean,
+    "ProviderIneligible" boolean, "TrustlineDenied" boolean, "ProviderUncertified" boolean, "UnableToLocateChildCare" boolean,
+    "TrustlineDeniedProviderName" text, "UnableToLocateChildCareChildName" text, "HearingCityStateZipCode" text, "LocalLegalAidCityStateZipCode" text,
+    "NoSpecialNeedsChildName" text, "CityStateZip" text, "ChildCareAuthorizationDescription" text, "ChildrenDisqualifiedName" text,
+    "ChildrenDisqualifiedNameDescription" text, "LicenseExemptProvider" text, "LicenseExempt" boolean, "ChildCareProvider" boolean,
+    "ChildrenDisqualified" boolean, "ChildCareAuthorization" boolean, "DaysHoursChange" boolean, "DaysHoursChangeDescription" text, "RateTypeOld2"
+    text, "RateNew2" text, "RateTypeNew2" text, "RateOld2" text, "Comments" text, "RateOld1" text, "RateTypeOld1" text, "RateNew1" text,
+    "RateTypeNew1" text, "EligibleSubsidized" boolean, "MoreInformation" boolean, "MoreInformationReason" text, "NOAHeader" text, "SpecialistNumber"
+    text, "NOAFooter" text, "ChangeReimbursementMethod" boolean, "CalWORKsMethod" boolean, "CalLearnMethod" boolean, "ReimbursementMethod" text,
+    "ReimbursementMethodNew" text, "ChangeReimbursementMethodReason" text, "CalWORKsProvider" boolean, "CalLearnProvider" boolean, "ChildName" text,
+    "FamCity" text, "FamState" text, "FamilySpecialistName" text, "FamilySpecialistPhone" text, "NOASpecialistName" text, "NOASpecialistPhone" text,
+    "FamilySpecialistExtension" text, "RequestRefferedDescription" text, "RequestHandlerName" text, "AgreementRecievedFrom" text,
+    "RequestRefferedContactName" text, "RequestRefferedPhoneNumber" text, "AdditionInformationFrom" text, "AdditionInformationDescription" text,
+    "EnclosedCalWORKsAgreement" boolean, "RequestReffered" boolean, "RequestAdditionInformation" boolean, "NOASpecialistTitle" text,
+    "NOASpecialistExtension" text, "ReferralAgencyTelephone" text, "ReferralAgencyAddress" text, "ReferralAgencyName" text, "TrustlineDeniedProvider"
+    text, "AuthorizationExpiring12MonthEffectiveDate" timestamp, "ProgramTransferEffectiveDate" timestamp, "NotInWelfareToWorkProgram" boolean,
+    "CalWORKsRequirementNotMet" boolean, "RequestedStopReimbursement" boolean, "NotEligibileForChildCare" boolean, "ProviderCalWORKsAssistance"
+    boolean, "TrustLineDenied" boolean, "IncomeExceed" boolean, "PostAidIneligibility" boolean, "PostAidIneligibilityReason" text,
+    "IncomeExceedAmount" text, "NotEligibileForChildCareDescription" text, "ExceedCalWORKsCashAidLimit" boolean, "AuthorizationExpiring12Month"
+    boolean, "ProgramTransfer" boolean, "AuthorizationExpiring6Month" boolean, "MissingDoc" boolean, "HearingAgencyCityStateZip" text,
+    "LocalAgencyCityStateZip" text, "ProviderName4" text, "Approved" boolean, "TrustlineApprovedProvider" boolean, "ChildCareHours4" numeric, "Rate4"
+    numeric, "CityFam" text, "StateFam" text, "TrustLineDeniedProvider" text, "NotWTWApprovedParent" boolean, "ChildSpecialNeedProofRequestDate"
+    timestamp, "NoChildSpecialNeedProof" boolean, "ProviderAsParentGuardian" boolean, "IneligibleForPostAidChildCare" boolean,
+    "OverCountyReimbursement" boolean, "NoParticipationInWelfarToWorkActivity" boolean, "NoHeathAndSaftyForm" boolean,
+    "IneligibleForPostAidChildCareReason" text, "NotApprovedCalWORKsProgram" boolean, "HourRate1" numeric, "DayRate1" numeric, "WeekRate1" numeric,
+    "MonthRate1" numeric, "HourRate2" numeric, "DayRate2" numeric, "WeekRate2" numeric, "MonthRate2" numeric, "HourRate3" numeric, "DayRate3" numeric,
+    "WeekRate3" numeric, "MonthRate3" numeric, "GroupID" integer, "RequiredDocument" text, "Spanish" boolean, "ProviderList" text, "Extension" text,
+    "ChildList" text, "Email" text, "CaseNumberPID" text, "AgencyFaxNumber" text, "PrimaryFirstName" text, "PrimaryLastName" text, "AgencyAddress1"
+    text, "AgencyAddress2" text, "DistributionNoticeGiven" text, "DistributionNoticeMailed" text, "BirthDate" timestamp, "FullTimeRate" numeric,
+    "RateType" text, "DayString" text, "X" text, "PartTimeRate" numeric, "FixedFee" numeric, "ProviderStreetAddress" text, "ProviderCity" text,
+    "ProviderZipCode" text, "AgencyAddress" text, "AgencyRepresentative" text, "ParticipantName" text, "Variable" text, "LicensedCenter" text,
+    "LicensedFamilyChildCare" text, "LastDayOfService" timestamp, "TypeOfChangeOtherDescription" text, "ChangeHours" numeric, "ChangeRate" numeric,
+    "ChangeOther" integer, "InitialApproval30Days" text, "DayRate" numeric, "DaysOfCare" text, "HoursOfCare" text, "FeesString" text, "HourRate" numeric,
+    "MonthRate" numeric, "WeekRate" numeric, "ProviderID" integer, "LicenseFamilyChildCare" text, "ProviderGroup" text, "ChangedOther" text,
+    "ProviderState" text, "HoursPaymentType" text, "GreetingHeader" text, "AgencyAdress" text, "SpecialistEmail" text, "CurrentDate" timestamp,
+    "FamilyPhoneNumber" text, "FormattedAppealsContact_ZALDEMEX" text, "Signature" text, "NeedHomlessness" boolean, "NeedDocumentation" boolean);
+CREATE OR REPLACE FUNCTION "rptcFamilyNOA"(proc text, noa integer) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE plpgsql STABLE AS $$
+DECLARE
+    j jsonb;
+    x jsonb;
+    t text;
+    k text := regexp_replace(regexp_replace(regexp_replace(proc, '^srpt(FamilyNOA_)?', ''), '_Spanish$', ''), '^DALLAFEN_Default_', '');
+BEGIN
+    SELECT to_jsonb(f) || to_jsonb(n) || coalesce(to_jsonb(l) - 'Image', '{}') || coalesce(to_jsonb(d), '{}') || jsonb_build_object(
+               'NOADate', n."NOADate", 'FamilyID', f."FamilyID", 'CaseNumber', f."CaseNumber", 'CaseNumberPID', concat_ws(' / ', f."CaseNumber", f."PID"),
+               'FamilyNameCaseNumber', concat_ws(' / ', d."FamilyName", f."CaseNumber"), 'ParticipantName', d."FamilyName",
+               'CityStateZip', d."CityState" || ' ' || coalesce(d."ZipCode", ''), 'FamCity', f."City", 'FamState', f."State", 'CityFam', f."City",
+               'StateFam', f."State", 'County', a."County", 'SpecialistName', d."Specialist", 'SpecialistPhone', ns."Phone",
+               'SpecialistExtension', ns."Extension", 'SpecialistTitle', ns."Title", 'SpecialistEmail', ns."Email", 'NOASpecialistName', d."Specialist",
+               'NOASpecialistPhone', ns."Phone", 'NOASpecialistExtension', ns."Extension", 'NOASpecialistTitle', ns."Title",
+               'FamilySpecialistName', fs."FirstName" || ' ' || fs."LastName", 'FamilySpecialistPhone', fs."Phone", 'FamilySpecialistExtension', fs."Extension",
+               'AgencyRepresentative', d."Specialist", 'AgencyAddress', concat_ws(' ', a."Address1", a."Address2"), 'AgencyStreetAddress', concat_ws(' ', a."Address1", a."Address2"),
+               'AgencyCityState', a."City" || ', ' || a."State", 'AgencyCityStateZip', a."City" || ', ' || a."State" || ' ' || coalesce(a."ZipCode", ''),
+               'AgencyZip', a."ZipCode", 'AgencyZipCode', a."ZipCode", 'AgencyCity', a."City", 'AgencyState', a."State", 'AgencyPhone', a."Phone",
+               'AgencyExtension', a."Extension", 'AgencyFaxNumber', a."FaxNumber", 'Extension', a."Extension", 'Email', a."EmailAddress",
+               'HearingAddress1', a."HearingAddress1", 'HearingAddress2', a."HearingAddress2", 'HearingCity', a."HearingCity", 'HearingState', a."HearingState",
+               'HearingZipCode', a."HearingZipCode", 'HearingAgencyCityStateZip', a."HearingCity" || ', ' || a."HearingState" || ' ' || coalesce(a."HearingZipCode", ''))
+           || jsonb_build_object('LocalLegalAidAddress1', a."LocalLegalAidAddress1", 'LocalLegalAidAddress2', a."LocalLegalAidAddress2",
+               'LocalLegalAidCity', a."LocalLegalAidCity", 'LocalLegalAidState', a."LocalLegalAidState", 'LocalLegalAidZipCode', a."LocalLegalAidZipCode",
+               'LocalAgencyCityStateZip', a."LocalLegalAidCity" || ', ' || a."LocalLegalAidState" || ' ' || coalesce(a."LocalLegalAidZipCode", ''),
+               'AppealsFax', a."AppealsFax", 'AppealsEmail', a."AppealsEmail", 'AgencyFeesPolicy', a."AgencyFeesPolicy", 'AgencyFeesPolicySpanish', a."AgencyFeesPolicySpanish",
+               'ChildName', k.names[1], 'ChildList', array_to_string(k.names, ', '), 'ProviderList', k.providers, 'Programs', k.programs, 'ProgramType', k.programs,
+               'ChildName1', k.names[1], 'ChildName2', k.names[2], 'ChildName3', k.names[3], 'ChildName4', k.names[4], 'ChildName5', k.names[5],
+               'ChildName6', k.names[6], 'ChildName7', k.names[7], 'ChildName8', k.names[8], 'DOB1', k.dobs[1], 'DOB2', k.dobs[2], 'DOB3', k.dobs[3],
+               'DOB4', k.dobs[4], 'DOB5', k.dobs[5], 'DOB6', k.dobs[6], 'DOB7', k.dobs[7], 'DOB8', k.dobs[8], 'GroupID', 1, 'GroupCounter', 1,
+               'StartDate', n."EffectiveDate", 'CertStartDate', f."CertStartDate", 'RecertDate', f."CertStopDate", 'TerminationDate', n."EffectiveDate",
+               'AppealDate', n."AppealDate", 'PID', f."PID")
+    INTO j
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN "srptFamilyNOA_Default"(noa) d ON true
+    LEFT JOIN "srptFamilyLetter"(noa) l ON true
+    LEFT JOIN "tlkpSpecialist" ns ON ns."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT sp.* FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = x."SpecialistID"
+                       WHERE x."FamilyID" = f."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) fs ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT array_agg(c."FirstName" || ' ' || c."LastName" ORDER BY c."BirthDate") names, array_agg(c."BirthDate" ORDER BY c."BirthDate") dobs,
+                              (SELECT string_agg(DISTINCT p."ProviderName", ', ') FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+                               JOIN "tblChild" c2 ON c2."ChildID" = s."ChildID" WHERE c2."FamilyID" = f."FamilyID"
+                                 AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate") providers,
+                              (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM "tblSchedule" s JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+                               JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID" JOIN "tblChild" c2 ON c2."ChildID" = s."ChildID"
+                               WHERE c2."FamilyID" = f."FamilyID" AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate") programs
+                       FROM "tblChild" c WHERE c."FamilyID" = f."FamilyID" AND c."TermDate" IS NULL) k ON true
+    WHERE n."FamilyNOAID" = noa;
+    IF j IS NULL THEN RETURN; END IF;
+    FOR t IN SELECT table_name FROM information_schema.tables WHERE table_schema = current_schema() AND table_name LIKE 'tlnkFamilyNOA\_%'
+               AND k IN (regexp_replace(substr(table_name, 15), '^DALLAFEN_Default_', ''),
+                         regexp_replace(regexp_replace(substr(table_name, 15), '^DALLAFEN_Default_', ''), '_(Denied|InitialApproval|Termination)$', '')) LOOP
+        EXECUTE format('SELECT to_jsonb(x) - ''FamilyNOAID'' FROM %I x WHERE x."FamilyNOAID" = $1', t) INTO x USING noa;
+        j := j || coalesce(x, '{}');
+    END LOOP;
+    -- What the notice leaves empty prints blank (text), unchecked (flags) or zero (numbers); dates stay empty.
+    SELECT jsonb_object_agg(a.attname, CASE a.atttypid WHEN 'text'::regtype THEN '""'::jsonb WHEN 'boolean'::regtype THEN 'false' ELSE '0' END)
+           || jsonb_strip_nulls(j) INTO j
+    FROM pg_attribute a WHERE a.attrelid = '"rptcFamilyNOARow"'::regclass AND a.attnum > 0
+      AND a.atttypid IN ('text'::regtype, 'boolean'::regtype, 'integer'::regtype, 'numeric'::regtype);
+    RETURN QUERY SELECT (jsonb_populate_record(NULL::"rptcFamilyNOARow", j)).*;
+END
+$$;
+
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptFamilyNOA_TALREVAN', 'srptFamilyNOA_Default_Original', 'srptFamilyNOA_ZENROVEX_Default_Termination',
+        'srptFamilyNOA_ZENROVEX_Default_Recertification', 'srptFamilyNOA_ZENROVEX_Default_Denial', 'srptFamilyNOA_ZENROVEX_Default_DelinquentFee',
+        'srptFamilyNOA_ZENROVEX_Default_Change', 'srptFamilyNOA_ZENROVEX_Default_Approval', 'srptFamilyNOA_TALREVAN_ST116_Spanish', 'srptFamilyNOA_TALREVAN_ST116',
+        'srptFamilyNOA_TALREVAN_ST109', 'srptFamilyNOA_TALREVAN_ST115', 'srptFamilyNOA_TALREVAN_ST110A', 'srptFamilyNOA_TALREVAN_ST110B', 'srptFamilyNOA_TALREVAN_ST110',
+        'srptFamilyNOA_TALREVAN_ST113', 'srptFamilyNOA_TALREVAN_ST112', 'srptFamilyNOA_TALREVAN_ST111', 'srptFamilyNOA_TALREVAN_ST114',
+        'srptFamilyNOA_ELRATIA_ST116_Spanish', 'srptFamilyNOA_ELRATIA_ST116', 'srptFamilyNOA_ELRATIA_ST109', 'srptFamilyNOA_ELRATIA_ST115',
+        'srptFamilyNOA_ELRATIA_ST110', 'srptFamilyNOA_ELRATIA_ST113', 'srptFamilyNOA_ELRATIA_ST112', 'srptFamilyNOA_ELRATIA_ST111', 'srptFamilyNOA_ELRATIA_ST114',
+        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
+        'srptFamilyNOA_DALLAFEN_Default_ST113', 'srptFamilyNOA_ST112', 'srptFamilyNOA_DALLAFEN_Default_ST111', 'srptFamilyNOA_VALSATRO_ST112',
+        'srptFamilyNOA_ELRATIA_ST106', 'srptFamilyNOA_VALSATRO_ST106', 'srptFamilyNOA_TALREVAN_ST106',
+        'srptFamilyNOA_ZALDEMEX_Default'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criNOAID" integer DEFAULT 0%s) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE sql STABLE AS
+            $f$ SELECT * FROM "rptcFamilyNOA"(%L, "criNOAID") $f$', n, CASE WHEN n LIKE '%ST106' THEN ', "criSpanish" boolean DEFAULT false' ELSE '' END, n);
+    END LOOP;
+END
+$$;
+
+-- The county office of education layout (MIRATIX) marks its boxes with an X.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyName" text, "StreetAddress" text, "City" text, "Mailed" text, "Given" text, "InitialApproval" text, "Denied" text, "Change" text,
+    "Terminated" text, "CertifiedMail" text, "EffectiveDate" timestamp, "ProgramType" text, "NOADate" timestamp, "AgencyName" text,
+    "AgencyStreetAddress" text, "AgencyCityStateZip" text, "SpecialistName" text, "AgencyPhone" text, "AgencyExtension" text,
+    "Determination" text, "Recertification" text, "FamilyID" integer, "RecertDate" timestamp, "ReviewDate" timestamp, "NeedEffectiveDate"
+    timestamp, "EligibilityEffectiveDate" timestamp, "NOAText" text, "Title5" text, "Title22" text, "EducationCode" text, "BoardPolicy"
+    text, "FundingTerms" text, "OtherJustification" text, "AppealsContact" text, "AppealsContactExtension" text, "OtherText" text,
+    "HoursText" text, "OtherEffectiveDate" timestamp, "HoursEffectiveDate" timestamp, "FeeRateType" text, "PartTimeFee" text, "FullTimeFee"
+    numeric, "OtherChildCareReceipts" text, "FamFeesEffectiveDate" timestamp, "State" text, "ZipCode" text, "FamilyFeeType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."FamilyName", r."StreetAddress", r."City", CASE WHEN r."Mailed" THEN 'X' ELSE '' END, CASE WHEN r."Given" THEN 'X' ELSE '' END, CASE WHEN
+           r."InitialApproval" THEN 'X' ELSE '' END, CASE WHEN r."Denied" THEN 'X' ELSE '' END, CASE WHEN r."Change" THEN 'X' ELSE '' END,
+           CASE WHEN r."Terminated" THEN 'X' ELSE '' END, CASE WHEN r."CertifiedMail" THEN 'X' ELSE '' END, r."EffectiveDate",
+           r."ProgramType", r."NOADate", r."AgencyName", r."AgencyStreetAddress", r."AgencyCityStateZip", r."SpecialistName",
+           r."AgencyPhone", r."AgencyExtension", CASE WHEN r."Determination" THEN 'X' ELSE '' END, CASE WHEN r."Recertification" THEN 'X'
+           ELSE '' END, r."FamilyID", r."RecertDate", r."ReviewDate", r."NeedEffectiveDate", r."EligibilityEffectiveDate", r."NOAText", CASE
+           WHEN r."Title5" THEN 'X' ELSE '' END, CASE WHEN r."Title22" THEN 'X' ELSE '' END, CASE WHEN r."EducationCode" THEN 'X' ELSE ''
+           END, CASE WHEN r."BoardPolicy" THEN 'X' ELSE '' END, CASE WHEN r."FundingTerms" THEN 'X' ELSE '' END, CASE WHEN
+           r."OtherJustification" THEN 'X' ELSE '' END, r."AppealsContact", r."AppealsContactExtension", r."OtherText", r."HoursText",
+           r."OtherEffectiveDate", r."HoursEffectiveDate", r."FeeRateType", r."PartTimeFee", r."FullTimeFee", CASE WHEN
+           r."OtherChildCareReceipts" THEN 'X' ELSE '' END, r."FamFeesEffectiveDate", r."State", r."ZipCode", r."FamilyFeeType"
+    FROM "rptcFamilyNOA"('srptFamilyNOA_MIRATIX', "criNOAID") r
+$$;
+
+-- The request for documentation (NOA type 3): a line for each document the notice asks for (in Spanish for a
+-- Spanish notice), on the agency's letterhead with its logo.
+CREATE OR REPLACE FUNCTION "srptRequestForDocumentation"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("RequiredDocument" text, "NOADate" timestamp, "Spanish" boolean, "ProviderList" text, "StreetAddress" text, "EffectiveDate" timestamp,
+    "AgencyName" text, "LogoFile" text, "Extension" text, "ChildList" text, "NOAText" text, "Email" text, "CaseNumberPID" text, "FamilyID"
+    integer, "AgencyFaxNumber" text, "CityState" text, "ZipCode" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FirstName" text,
+    "LastName" text, "AgencyAddress1" text, "AgencyAddress2" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+    "AgencyPhoneNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN r."Spanish" THEN coalesce(d."RequiredDocumentSpanish", d."RequiredDocument") ELSE d."RequiredDocument" END, r."NOADate",
+           r."Spanish", r."ProviderList", r."StreetAddress", r."EffectiveDate", r."AgencyName", r."LogoFile", r."Extension", r."ChildList",
+           r."NOAText", r."Email", r."CaseNumberPID", r."FamilyID", r."AgencyFaxNumber", r."CityState", r."ZipCode", r."PrimaryFirstName",
+           r."PrimaryLastName", r."FirstName", r."LastName", r."AgencyAddress1", r."AgencyAddress2", r."AgencyCity", r."AgencyState",
+           r."AgencyZipCode", r."AgencyPhoneNumber", ai."Image"
+    FROM "rptcFamilyNOA"('srptRequestForDocumentation', "criNOAID") r
+    LEFT JOIN "tlnkFamilyNOARequiredDocument" x ON x."FamilyNOAID" = "criNOAID"
+    LEFT JOIN "tlkpRequiredDocument" d ON d."RequiredDocumentID" = x."RequiredDocumentID"
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1) ai ON true
+    ORDER BY d."RequiredDocument"
+$$;
+
+-- The notice layouts' sub-reports: the family's need statuses (primary, secondary parent and child) and
+-- eligibilities in force on the notice's effective date, the providers of the schedules it names (else the
+-- family's then), and the children it concerns (those of its schedules, else the family's children).
+CREATE OR REPLACE FUNCTION "rptcFamilyNOAChildren"(noa integer) RETURNS TABLE ("ChildID" integer, "ChildName" text, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."FirstName" || ' ' || c."LastName", c."BirthDate" FROM "tlnkFamilyNOA" n JOIN "tblChild" c ON c."FamilyID" = n."FamilyID"
+    WHERE n."FamilyNOAID" = noa AND (NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = noa)
+          OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x JOIN "tblSchedule" s ON s."ScheduleID" = x."ScheduleID" WHERE x."FamilyNOAID" = noa AND s."ChildID" = c."ChildID"))
+    ORDER BY c."BirthDate"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_TALREVAN_ST111_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT "ChildName" FROM "rptcFamilyNOAChildren"("criNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Default_ST112_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT "ChildName" FROM "rptcFamilyNOAChildren"("criNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ELRATIA_ST110_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text, "ChildID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ChildName", "ChildID" FROM "rptcFamilyNOAChildren"("criNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ELRATIA_ST112_Children"("criFamilyNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT "ChildName", "BirthDate" FROM "rptcFamilyNOAChildren"("criFamilyNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Provider"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ProviderStreetAddress" text, "ProviderCityState" text, "ProviderZip" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderID", p."ProviderName", concat_ws(' ', p."Address1", p."Address2"), p."City" || ', ' || p."State", p."ZipCode"
+    FROM "tlnkFamilyNOA" n JOIN "tblChild" c ON c."FamilyID" = n."FamilyID" JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate"
+      AND (NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = n."FamilyNOAID")
+           OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = n."FamilyNOAID" AND x."ScheduleID" = s."ScheduleID"))
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX_Eligibility"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("FamilyEligibilityID" integer, "Eligibility" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."FamilyEligibilityID", e."Eligibility" FROM "tlnkFamilyNOA" n JOIN "tlnkFamilyEligibility" x ON x."FamilyID" = n."FamilyID"
+    JOIN "tlkpEligibility" e ON e."EligibilityID" = x."EligibilityID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
+    ORDER BY e."Eligibility"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX_Need_CARENET"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("PrimaryNeedStatus" text, "SecondaryNeedStatus" text, "ChildNeedStatus" text) LANGUAGE sql STABLE AS $$
+    SELECT string_agg(s."NeedStatus", ', ') FILTER (WHERE coalesce(x."FamilyMemberID", 1) = 1),
+           string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" = 2), string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" > 2)
+    FROM "tlnkFamilyNOA" n JOIN "tlnkFamilyNeedStatus" x ON x."FamilyID" = n."FamilyID" JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
+$$;
