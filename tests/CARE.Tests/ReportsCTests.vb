@@ -382,4 +382,19 @@ Public Class ReportsCTests
             If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
         Next
     End Sub
+    <Fact>
+    Public Sub J160_BulkNoticesAndSignature()
+        ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.
+        Assert.Contains("name=""CalledFrom"" value=""ARAging""", Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging"))
+        AssertPdf(Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026",
+                       "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
+                       "GivenDate", "03/31/2026", "NOAText", "Owed " & T, "DelinquentFee", "true", "Mailed", "true"), "Pat Fam" & T, "Owed " & T)
+        Assert.Equal(1, CInt(Sql("SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & Fam & " AND ""NOAText"" = 'Owed " & T & "' AND ""DelinquentFee""")))
+        ' The signature is kept for the notice printed last in the session.
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1")
+        Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())
+        Assert.Contains("SaveSignature", Site.GetPage("/Reports/FamilyNOAReport/SignatureCriteriaForm"))
+        Assert.Contains("Success", Site.Post("/Reports/FamilyNOAReport/SaveSignature", "Signature", "data:image/png;base64,iVBORw0KGgo" & T))
+        Assert.Equal("data:image/png;base64,iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tlnkFamilyNOAImage"" WHERE ""FamilyNOAID"" = " & noa))
+    End Sub
 End Class

@@ -1939,7 +1939,7 @@ BEGIN
         'srptFamilyNOA_SydeRex', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
         'srptFamilyNOA_DALLAFEN_Default_ST113', 'srptFamilyNOA_ST112', 'srptFamilyNOA_DALLAFEN_Default_ST111', 'srptFamilyNOA_VALSATRO_ST112',
         'srptFamilyNOA_ELRATIA_ST106', 'srptFamilyNOA_VALSATRO_ST106', 'srptFamilyNOA_TALREVAN_ST106',
-        'srptFamilyNOA_ZALDEMEX_Default'] LOOP
+        'srptFamilyNOA_ZALDEMEX_Default', 'srptFamilyNOA_DefaultOriginal'] LOOP
         EXECUTE format('CREATE OR REPLACE FUNCTION %I("criNOAID" integer DEFAULT 0%s) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE sql STABLE AS
             $f$ SELECT * FROM "rptcFamilyNOA"(%L, "criNOAID") $f$', n, CASE WHEN n LIKE '%ST106' THEN ', "criSpanish" boolean DEFAULT false' ELSE '' END, n);
     END LOOP;
@@ -2039,4 +2039,88 @@ RETURNS TABLE ("PrimaryNeedStatus" text, "SecondaryNeedStatus" text, "ChildNeedS
            string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" = 2), string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" > 2)
     FROM "tlnkFamilyNOA" n JOIN "tlnkFamilyNeedStatus" x ON x."FamilyID" = n."FamilyID" JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
     WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
+$$;
+
+-- Bulk notices of action (J160, from the A/R aging or the recertification list): a notice for each family the list
+-- gives, of the type, dates, texts, actions and distribution chosen (the effective date, when none is given, the
+-- family's certification stop plus NumberOfDays), with the documents asked for; the new notices, which the bulk
+-- report prints each in its layout. The names the code calls the old default layout by are both served.
+CREATE OR REPLACE FUNCTION "rptcFamilyNOABulk"(fams integer[], stops timestamp[], typ integer, noadate timestamp, eff timestamp, days integer,
+    appeal timestamp, txt text, just text, f_init boolean, f_denied boolean, f_change boolean, f_pay boolean, f_delinq boolean, f_term boolean,
+    f_det boolean, f_ref boolean, f_inel boolean, f_rcpt boolean, f_reqchg boolean, f_check boolean, f_recert boolean, mailed boolean,
+    given boolean, certified boolean, other boolean, otherdesc text, tracking text, printaddr integer, usr integer, givedate timestamp, docs text)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
+LANGUAGE sql VOLATILE AS $$
+    WITH ins AS (
+        INSERT INTO "tlnkFamilyNOA" ("FamilyNOAID", "FamilyID", "Spanish", "NOADate", "EffectiveDate", "AppealDate", "NOAText", "ActionJustification",
+            "ReportFormat", "PrintAddress", "InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange",
+            "DelinquentFee", "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "TypeOfChangeHours", "TypeOfChangeRate",
+            "TypeOfChangeLeaveOfAbsence", "TypeOfChangeOther", "Given", "GiveDate", "CertifiedMail", "Mailed", "OtherDistribution", "OtherDistributionDesc",
+            "TrackingNumber", "OtherChildCareReceipts", "ExcludePrivateScheduleHours", "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms",
+            "OtherJustification", "Printed", "SpecialistID", "EntryUserID", "EntryDate")
+        SELECT (SELECT coalesce(max(x."FamilyNOAID"), 0) FROM "tlnkFamilyNOA" x) + row_number() OVER (ORDER BY f."PrimaryLastName", f."FamilyID"),
+               f."FamilyID", coalesce(f."Spanish", false), coalesce(noadate, current_date), coalesce(eff, l.stop + coalesce(days, 0) * interval '1 day', current_date),
+               appeal, txt, just, coalesce(typ, 1), coalesce(printaddr, 1), f_init, f_denied, f_change, f_recert, f_det, f_term, f_pay, f_delinq, f_ref, f_inel,
+               f_rcpt, f_reqchg, f_check, false, false, false, false, given, givedate, certified, mailed, other, otherdesc, tracking,
+               false, false, false, false, false, false, false, false, false,
+               (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1), usr, now()
+        FROM (SELECT DISTINCT ON (u.fam) u.fam, u.stop FROM unnest(fams, stops) u(fam, stop)) l JOIN "tblFamily" f ON f."FamilyID" = l.fam
+        RETURNING *),
+    doc AS (INSERT INTO "tlnkFamilyNOARequiredDocument" ("FamilyNOAID", "RequiredDocumentID")
+            SELECT ins."FamilyNOAID", d::int FROM ins, unnest(string_to_array(docs, ',')) d WHERE trim(d) <> '' RETURNING 1)
+    SELECT ins."FamilyNOAID", ins."ReportFormat", ins."Spanish", ins."Change", ins."Denied", ins."InitialApproval", ins."Terminated", ins."Determination",
+           ins."PaymentChange", ins."Referral", ins."Ineligibility", ins."Checklist", ins."ReqRcpt", ins."ReqChange", ins."FamilyID"
+    FROM ins ORDER BY ins."FamilyNOAID"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyRecertification_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criAppealDate" timestamp DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1, "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criLanguage" integer DEFAULT 2, "criRequireActiveSchedule" boolean DEFAULT false, "criRequireDocumentIDs" text DEFAULT NULL,
+    "criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
+    "criNOAText" text DEFAULT NULL, "criActionJustification" text DEFAULT NULL, "criInitialApproval" boolean DEFAULT false, "criDenied" boolean DEFAULT false,
+    "criChange" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false, "criDelinquentFee" boolean DEFAULT false, "criTerminated" boolean DEFAULT false,
+    "criDetermination" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false, "criReqRcpt" boolean DEFAULT false,
+    "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false, "criRecertification" boolean DEFAULT false, "criMailed" boolean DEFAULT false,
+    "criGiven" boolean DEFAULT false, "criCertifiedMail" boolean DEFAULT false, "criOtherDistribution" boolean DEFAULT false,
+    "criOtherDistributionDesc" text DEFAULT NULL, "criTrackingNumber" text DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
+LANGUAGE sql VOLATILE AS $$
+    WITH r AS (SELECT * FROM "srptFamilyRecertification"("criDivisionID", "criSpecialistID", "criProgramGroupID", NULL, "criStartDate", "criStopDate",
+                   "criSortOption", "criFamilyTerm", "criChildTerm", "criAgencyOwnedCenter", "criLanguage", "criRequireActiveSchedule"))
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), "criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
+        "criActionJustification", "criInitialApproval", "criDenied", "criChange", "criPaymentChange", "criDelinquentFee", "criTerminated", "criDetermination",
+        "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist", "criRecertification", "criMailed", "criGiven", "criCertifiedMail",
+        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate",
+        "criRequireDocumentIDs")
+$$;
+CREATE OR REPLACE FUNCTION "srptARAging_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criAppealDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" integer DEFAULT 0, "criDataSource" integer DEFAULT 0,
+    "criARAgingCategory" integer DEFAULT 0, "criFamilyTermShow" integer DEFAULT 0, "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" integer DEFAULT 0, "criTANF" integer DEFAULT 2, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criLanguage" integer DEFAULT 2,
+    "criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
+    "criNOAText" text DEFAULT NULL, "criActionJustification" text DEFAULT NULL, "criInitialApproval" boolean DEFAULT false, "criDenied" boolean DEFAULT false,
+    "criChange" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false, "criDelinquentFee" boolean DEFAULT false, "criTerminated" boolean DEFAULT false,
+    "criDetermination" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false, "criReqRcpt" boolean DEFAULT false,
+    "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false, "criRecertification" boolean DEFAULT false, "criMailed" boolean DEFAULT false,
+    "criGiven" boolean DEFAULT false, "criCertifiedMail" boolean DEFAULT false, "criOtherDistribution" boolean DEFAULT false,
+    "criOtherDistributionDesc" text DEFAULT NULL, "criTrackingNumber" text DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
+LANGUAGE sql VOLATILE AS $$
+    WITH r AS (SELECT * FROM "srptARAging"("criDivisionID", "criFamilyID", "criProgramGroupID", "criProgramID", "criStartDate", "criStopDate",
+                   "criSpecialistID", "criSortBySpecialist", "criDataSource", "criARAgingCategory", "criFamilyTermShow", "criFamilyTermFrom",
+                   "criFamilyTermTo", "criExcludeBalance", "criTANF", "criVoid", "criProviderID", "criLanguage"))
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), "criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
+        "criActionJustification", "criInitialApproval", "criDenied", "criChange", "criPaymentChange", "criDelinquentFee", "criTerminated", "criDetermination",
+        "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist", "criRecertification", "criMailed", "criGiven", "criCertifiedMail",
+        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate", NULL)
 $$;
