@@ -2074,53 +2074,45 @@ LANGUAGE sql VOLATILE AS $$
            ins."PaymentChange", ins."Referral", ins."Ineligibility", ins."Checklist", ins."ReqRcpt", ins."ReqChange", ins."FamilyID"
     FROM ins ORDER BY ins."FamilyNOAID"
 $$;
-CREATE OR REPLACE FUNCTION "srptFamilyRecertification_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
-    "criProgramGroupID" integer DEFAULT 0, "criAppealDate" timestamp DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
-    "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1, "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2,
-    "criLanguage" integer DEFAULT 2, "criRequireActiveSchedule" boolean DEFAULT false, "criRequireDocumentIDs" text DEFAULT NULL,
-    "criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
+DO $$
+DECLARE
+    common text := '"criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
     "criNOAText" text DEFAULT NULL, "criActionJustification" text DEFAULT NULL, "criInitialApproval" boolean DEFAULT false, "criDenied" boolean DEFAULT false,
     "criChange" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false, "criDelinquentFee" boolean DEFAULT false, "criTerminated" boolean DEFAULT false,
     "criDetermination" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false, "criReqRcpt" boolean DEFAULT false,
     "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false, "criRecertification" boolean DEFAULT false, "criMailed" boolean DEFAULT false,
     "criGiven" boolean DEFAULT false, "criCertifiedMail" boolean DEFAULT false, "criOtherDistribution" boolean DEFAULT false,
     "criOtherDistributionDesc" text DEFAULT NULL, "criTrackingNumber" text DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
-    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL';
+    ret text := 'RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
                "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
-               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
-LANGUAGE sql VOLATILE AS $$
-    WITH r AS (SELECT * FROM "srptFamilyRecertification"("criDivisionID", "criSpecialistID", "criProgramGroupID", NULL, "criStartDate", "criStopDate",
-                   "criSortOption", "criFamilyTerm", "criChildTerm", "criAgencyOwnedCenter", "criLanguage", "criRequireActiveSchedule"))
-    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), "criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)';
+    pass text := '"criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
         "criActionJustification", "criInitialApproval", "criDenied", "criChange", "criPaymentChange", "criDelinquentFee", "criTerminated", "criDetermination",
         "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist", "criRecertification", "criMailed", "criGiven", "criCertifiedMail",
-        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate",
+        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate"';
+BEGIN
+    EXECUTE format('CREATE OR REPLACE FUNCTION "srptFamilyRecertification_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criAppealDate" timestamp DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1, "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criLanguage" integer DEFAULT 2, "criRequireActiveSchedule" boolean DEFAULT false, "criRequireDocumentIDs" text DEFAULT NULL,
+    %1$s) %2$s LANGUAGE sql VOLATILE AS $f$
+    WITH r AS (SELECT * FROM "srptFamilyRecertification"("criDivisionID", "criSpecialistID", "criProgramGroupID", NULL, "criStartDate", "criStopDate",
+                   "criSortOption", "criFamilyTerm", "criChildTerm", "criAgencyOwnedCenter", "criLanguage", "criRequireActiveSchedule"))
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), %3$s,
         "criRequireDocumentIDs")
-$$;
-CREATE OR REPLACE FUNCTION "srptARAging_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    $f$', common, ret, pass);
+    EXECUTE format('CREATE OR REPLACE FUNCTION "srptARAging_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
     "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criAppealDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" integer DEFAULT 0, "criDataSource" integer DEFAULT 0,
     "criARAgingCategory" integer DEFAULT 0, "criFamilyTermShow" integer DEFAULT 0, "criFamilyTermFrom" timestamp DEFAULT NULL,
     "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" integer DEFAULT 0, "criTANF" integer DEFAULT 2, "criVoid" integer DEFAULT 0,
     "criProviderID" integer DEFAULT NULL, "criLanguage" integer DEFAULT 2,
-    "criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
-    "criNOAText" text DEFAULT NULL, "criActionJustification" text DEFAULT NULL, "criInitialApproval" boolean DEFAULT false, "criDenied" boolean DEFAULT false,
-    "criChange" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false, "criDelinquentFee" boolean DEFAULT false, "criTerminated" boolean DEFAULT false,
-    "criDetermination" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false, "criReqRcpt" boolean DEFAULT false,
-    "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false, "criRecertification" boolean DEFAULT false, "criMailed" boolean DEFAULT false,
-    "criGiven" boolean DEFAULT false, "criCertifiedMail" boolean DEFAULT false, "criOtherDistribution" boolean DEFAULT false,
-    "criOtherDistributionDesc" text DEFAULT NULL, "criTrackingNumber" text DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
-    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
-               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
-               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
-LANGUAGE sql VOLATILE AS $$
+    %1$s) %2$s LANGUAGE sql VOLATILE AS $f$
     WITH r AS (SELECT * FROM "srptARAging"("criDivisionID", "criFamilyID", "criProgramGroupID", "criProgramID", "criStartDate", "criStopDate",
                    "criSpecialistID", "criSortBySpecialist", "criDataSource", "criARAgingCategory", "criFamilyTermShow", "criFamilyTermFrom",
                    "criFamilyTermTo", "criExcludeBalance", "criTANF", "criVoid", "criProviderID", "criLanguage"))
-    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), "criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
-        "criActionJustification", "criInitialApproval", "criDenied", "criChange", "criPaymentChange", "criDelinquentFee", "criTerminated", "criDetermination",
-        "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist", "criRecertification", "criMailed", "criGiven", "criCertifiedMail",
-        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate", NULL)
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), %3$s, NULL)
+    $f$', common, ret, pass);
+END
 $$;
