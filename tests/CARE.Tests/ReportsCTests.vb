@@ -282,6 +282,10 @@ Public Class ReportsCTests
         AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000", "5.0000", "Attended")
         Assert.Equal("125.5000,1500.0000,0.1250", Sql("SELECT concat_ws(',', ""SectionIIITotalRevenueTotal"", ""SectionIVTotalStaffCostCurrent"", ""SectionIVIndirectCostsPercentage"") " &
                      "FROM ""srptFENVARIO8501DORTANOR""('2026-03-01', '2026-03-31', 1, 1, 0, 0, " & Prov & ", 0, false, false)"))
+        ' The county layouts (FENVARIO8501Format 2 to 4) run the county procedures on the same rows.
+        For Each county In {"2", "3", "4"}
+            AssertPdf(WithOption("FENVARIO8501Format", county, Function() Fenvario("FENVARIO8501DORTANORReport", "DisplayReport", "0")), "42", "22")
+        Next
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FENVARIO8501DORTANORReport/DisplayReport", "DivisionID", "1",
                         "StartDate", "03/31/2026", "StopDate", "03/01/2026", "AgencyOwnedCenter", "1", "DataSource", "0"))
     End Sub
@@ -313,6 +317,7 @@ Public Class ReportsCTests
         SaveHeaderAndAccounting(controller, "SectionIIIHeadStartCurrent", "7.25")
         AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
         AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
+        AssertPdf(WithOption("FENVARIO9500Format", "2", Function() Fenvario(controller, "DisplayReport", "0")), "42", "22")
     End Sub
     ''' <summary>Sets a system option (made when missing) while a report runs, then puts it back (or removes it).</summary>
     Private Function WithOption(name As String, value As String, run As Func(Of String)) As String
