@@ -445,6 +445,11 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');
 
+-- reports-d: the security object of the report preview (PreviewReportController checks the report's view right).
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'PreviewReport', 'Preview Report', 2, 'PreviewReport'
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'PreviewReport');
+
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
 
@@ -515,6 +520,9 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
         ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- utilities: the case number input mask switch that the system options screen reads without a default (off: one mask).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'MultipleCaseNumberMask', 'False' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'MultipleCaseNumberMask');
 -- reports-c: the family notice of action's layout options, read without a default (ZENROVEX 4: the default staff
 -- layout; the others their standard ones; fee projections off), and the NOA screen's "print first page only" default
 -- (frmFamilyNOAEdit.PrintFirstPageOnly's DefaultValue, off) that the NOA report reads.

@@ -41,6 +41,33 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
+    <Fact>
+    Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
+        Dim code = "C" & TestData.UniqueText()
+        Dim text = "Notice " & TestData.UniqueText()
+        Using db As New CAREEntities
+            Dim type As New FamilyNOAType With {.Name = "Type " & code}
+            Dim category As New FamilyNOACategory With {.Name = "Category " & code, .Code = code}
+            db.FamilyNOATypes.AddObject(type)
+            db.FamilyNOACategories.AddObject(category)
+            db.SaveChanges()
+            db.FamilyNOATemplates.AddObject(New FamilyNOATemplate With {.FamilyNOATypeID = type.ID, .FamilyNOACategoryID = category.ID, .NOAText = text})
+            db.SaveChanges()
+        End Using
+        Dim query = "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=" & code
+        Assert.Contains("""count"":1", Site.GetPage("/CaseManagement/ChildProgram/NOATemplateCount" & query))
+        Dim generated = Site.GetPage("/CaseManagement/ChildProgram/GenerateNOA" & query & "&TemplateID=0")
+        Dim noaID = CInt(Regex.Match(generated, """NOAID"":(\d+)").Groups(1).Value)
+        Using db As New CAREEntities
+            Dim noa = db.FamilyNOAs.Single(Function(n) n.ID = noaID)
+            Assert.Equal(familyID, noa.FamilyID)
+            Assert.Equal(text, noa.NOAText)
+        End Using
+    End Sub
+
     ''' <summary>J057: a provider is added (a missing provider type refused) and its general and program tabs save.</summary>
     <Fact>
     Public Sub ProviderIsAddedAndItsTabsSave()
@@ -60,7 +87,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab.</summary>
+    ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -69,6 +96,7 @@ Public Class ChildProviderScreenTests
 
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Assert.Contains("/CaseManagement/Schedule/Show/" & scheduleID & """", Site.GetPage("/CaseManagement/Child/Schedules/" & childID))
+        Assert.Contains("/CaseManagement/Child/Show/" & childID & """", Site.GetPage("/CaseManagement/Provider/Children/" & providerID))
         Using db As New CAREEntities
             Dim schedule = db.Schedules.Single(Function(s) s.ID = scheduleID)
             Assert.Equal(providerID, schedule.ProviderID)
@@ -80,7 +108,7 @@ Public Class ChildProviderScreenTests
     ''' J072 and the rules its rows rest on: a weekly row added to the schedule's working copy is saved; its rate is
     ''' checked against the regional market rate (RMR) and its days against the provider's hours.
     ''' </summary>
-    <Fact(Skip:="Passes alone; after the whole suite a lookup row it reads is missing (order dependence not yet traced).")>
+    <Fact>
     Public Sub WeeklyRowIsSavedAndCheckedAgainstTheRMRAndTheProviderHours()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -103,13 +131,24 @@ Public Class ChildProviderScreenTests
                 .ProviderTypeID = providerTypeID, .AgeBracketID = bracket.ID, .CareTimeID = careTime.ID, .RateTypeID = rateType.ID, .Rate = 250})
             db.SaveChanges()
             rateTypeID = rateType.ID
-            regularID = db.PaymentTypes.Single(Function(t) t.Code = "01").ID
+            ' The schedule code names the regular payment type by its code, 01: made here where the database lacks it.
+            Dim regular = db.PaymentTypes.FirstOrDefault(Function(t) t.Code = "01")
+            If regular Is Nothing Then
+                regular = New PaymentType With {.Name = "Regular", .Code = "01", .ShowOnProviderPaymentEntry = True}
+                db.PaymentTypes.AddObject(regular)
+                db.SaveChanges()
+            End If
+            regularID = regular.ID
         End Using
 
         Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
         Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
+        ' The child has no program: the row's form still opens (the schedule's program is then 0).
+        Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
         Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                   "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+        ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
+        Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
         Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
         Using db As New CAREEntities
             Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)
@@ -129,7 +168,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J059, J062, J064, J068) and the
+    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J058, J059, J062, J064, J068) and the
     ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
     ''' </summary>
     <Theory>
@@ -145,6 +184,7 @@ Public Class ChildProviderScreenTests
     <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}")>
     <InlineData("/CaseManagement/Child/{c}/FixedPayment/Add", "Child/FixedPayment/{c}", "ChildID={c}|StartDate=01/01/2027|ProgramID={g}|Amount=10|Description={u}")>
     <InlineData("/CaseManagement/ProviderContact/Add?parentId={p}", "Provider/Contact/{p}", "ProviderID={p}|Detail={d}")>
+    <InlineData("/CaseManagement/ProviderDirectDepositNotification/Add?parentId={p}", "Provider/DirectDeposit/{p}", "ProviderID={p}|PaymentStartDate=01/01/2027|PaymentStopDate=01/31/2027|DetailDescription1={u}")>
     Public Sub SubScreenAddsARowThatItsTabLists(addPath As String, tab As String, fields As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -159,6 +199,53 @@ Public Class ChildProviderScreenTests
         Assert.NotEqual("", action)
         Site.Post(action, fill(fields).Split("|"c).SelectMany(Function(f) f.Split({"="c}, 2)).ToArray())
         Assert.Contains(If(fields.Contains("{d}"), digits, unique), Site.GetPage("/CaseManagement/" & fill(tab)))
+    End Sub
+
+    ''' <summary>
+    ''' A family note saved with "send message" is sent to the family's phone it names: kept as a text sent to the family,
+    ''' and the note's last-sent date set.
+    ''' </summary>
+    <Fact>
+    Public Sub FamilyNoteSentAsMessageIsKeptAsATextToTheFamily()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim text = "Note " & TestData.UniqueText()
+        Dim contactID, typeID As Integer
+        Using db As New CAREEntities
+            Dim contact As New FamilyContact With {.FamilyID = familyID, .ContactTypeID = 1, .ParentTypeID = 1, .Detail = "5551230000", .AddSMS = True}
+            Dim type As New FamilyNoteType With {.Name = "Type " & text, .Code = "01"}
+            db.FamilyContacts.AddObject(contact)
+            db.FamilyNoteTypes.AddObject(type)
+            db.SaveChanges()
+            contactID = contact.ID
+            typeID = type.ID
+        End Using
+        Site.Post("/CaseManagement/Family/" & familyID & "/CaseNotes/Create?parentId=0", "FamilyID", familyID.ToString(), "NotesDate", "01/05/2027",
+                  "Notes", text, "FamilyNoteTypeID", typeID.ToString(), "FamilyCommunicationID", contactID.ToString(), "Viewed", "false", "SendMessage", "true")
+        Using db As New CAREEntities
+            Assert.Equal(Date.Today, db.FamilyCaseNotes.Single(Function(n) n.Notes = text).LastSentDate.Value)
+        End Using
+        Assert.Equal(1L, AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = @p0 AND ""Message"" = @p1", familyID, text))
+    End Sub
+
+    ''' <summary>A notice's ST1-10A provider documents: those assigned on the selector are listed as the notice's, the others not.</summary>
+    <Fact>
+    Public Sub NoticeListsTheProviderDocumentsAssignedToIt()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim assigned As New FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument With {.Code = "A", .Name = "License " & TestData.UniqueText()}
+        Dim other As New FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument With {.Code = "B", .Name = "Rates " & TestData.UniqueText()}
+        Dim noa As New FamilyNOA With {.FamilyID = familyID, .NOADate = Date.Today, .EffectiveDate = Date.Today}
+        Using db As New CAREEntities
+            db.FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocuments.AddObject(assigned)
+            db.FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocuments.AddObject(other)
+            db.FamilyNOAs.AddObject(noa)
+            db.SaveChanges()
+        End Using
+        Dim query = noa.ID & "?parentID=" & familyID & "&docType=0"
+        Site.Post("/CaseManagement/FamilyNOA/Update_DALLAFEN_TALREVAN_ST110A_Documents/" & query, "assigned_documents", assigned.ID.ToString(),
+                  "ViewURL", "~/Areas/CaseManagement/Views/FamilyNOA/DALLAFEN/TALREVAN/ProviderDocumentSelector.ascx")
+        Dim listed = Site.GetPage("/CaseManagement/FamilyNOA/DALLAFEN_TALREVAN_Documents/" & query)
+        Assert.Contains(assigned.Name, listed)
+        Assert.DoesNotContain(other.Name, listed)
     End Sub
 
     ''' <summary>J002's check: best-interest absence days are counted in the fiscal year against the maximum option.</summary>

@@ -33,6 +33,30 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName"
 $$;
 
+-- ProviderRepository.Children (the provider's Children tab): each schedule that a child has with the provider, the
+-- child's age today, the schedule's regular (payment type 01) and vacation (02) rates and its rows' program codes,
+-- and the family's primary specialist.
+CREATE OR REPLACE FUNCTION "Provider_ChildList"("criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("ChildID" integer, "ChildAge" numeric, "ChildName" text, "ProviderID" integer, "StopDate" timestamp,
+    "RegFullTimeRate" numeric, "RegPartTimeRate" numeric, "ProgramCode" text, "VacFullTimeRate" numeric,
+    "VacPartTimeRate" numeric, "FamilySpecialistName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", round((extract(epoch FROM age(localtimestamp, c."BirthDate")) / 31557600)::numeric, 1),
+           c."LastName" || ', ' || c."FirstName", s."ProviderID", s."StopDate",
+           max(d."FullTimeRate") FILTER (WHERE t."PaymentTypeCode" = '01'), max(d."PartTimeRate") FILTER (WHERE t."PaymentTypeCode" = '01'),
+           string_agg(DISTINCT g."ProgramCode", ', '),
+           max(d."FullTimeRate") FILTER (WHERE t."PaymentTypeCode" = '02'), max(d."PartTimeRate") FILTER (WHERE t."PaymentTypeCode" = '02'),
+           (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+            WHERE fs."FamilyID" = c."FamilyID" ORDER BY fs."PrimarySpecialist" DESC, fs."FamilySpecialistID" LIMIT 1)
+    FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    LEFT JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
+    LEFT JOIN "tlkpPaymentType" t ON t."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = d."ProgramID"
+    WHERE s."ProviderID" = "criProviderID"
+    GROUP BY s."ScheduleID", c."ChildID"
+    ORDER BY c."LastName", c."FirstName", s."StopDate" DESC NULLS FIRST
+$$;
+
 -- ProviderRepository.Search_TrustLine: providers by ID, secondary ID, name (part) and case number (part); empty
 -- criteria match all.
 CREATE OR REPLACE FUNCTION "SearchProviderTrustline"("criProviderID" integer DEFAULT NULL, "criSecondaryID" text DEFAULT NULL,
@@ -80,6 +104,15 @@ CREATE OR REPLACE FUNCTION "NOATemplateCount"("criFamilyID" integer DEFAULT NULL
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode")
+$$;
+
+-- GetNOATemplateID: the template that GenerateNOA takes when none was chosen (the one the count found), the first of
+-- NOATemplateList; 0 when there is none.
+CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criNOACategoryCode" text DEFAULT NULL)
+RETURNS smallint
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT "NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") LIMIT 1), 0)::smallint
 $$;
 
 -- ScheduleController.MaximumEnrollmentCheck: 1 when the provider (classroom) has a maximum enrollment and as many
@@ -147,7 +180,8 @@ $$;
 -- effect on the schedule's date (today with criUseCurrentDate) for the provider's RMR description, the provider
 -- type, the child's age bracket on that date, the row's care time (its weekly hours, else its hours, within the care
 -- time's range) and rate type, times the RMR multiplier in effect for the description (1 when none applies).
--- The row's rate is its part-time rate for a part-time care time, else its full-time rate.
+-- The row's rate is its part-time rate for a part-time care time, else its full-time rate. Where age brackets or care
+-- times overlap, a row is checked once, against one that has an RMR (as ValidateRMR.ReturnRMR takes one that has).
 CREATE OR REPLACE FUNCTION "Schedule_ValidateRMR"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
     "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
@@ -196,12 +230,36 @@ LANGUAGE sql STABLE AS $$
            r."RateTypeID", coalesce(r.ctcode, ''), r.rate, r.descid, r.eff, (r.mult)."EffectiveDate", coalesce((r.mult)."Multiplier", 1),
            (r.rmr)."Rate", (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1),
            coalesce(r.rate > (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1), false)
-    FROM r LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = r.ptid
+    FROM (SELECT DISTINCT ON (r."ScheduleDetailID") r.* FROM r
+          ORDER BY r."ScheduleDetailID", (r.rmr) IS NULL, r."AgeBracketId" DESC, r."CareTimeID" DESC) r
+    LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = r.ptid
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = r."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = r."RateTypeID"
     LEFT JOIN "tlkpRMRDescription" de ON de."RMRDescriptionID" = r.descid
     WHERE r.rate IS NOT NULL AND ((r.rmr) IS NULL OR r.rate > (r.rmr)."Rate" * coalesce((r.mult)."Multiplier", 1))
     ORDER BY r."PaymentTypeID", r."ScheduleDetailID"
+$$;
+
+-- ValidateRMR.atm (the weekly rows' totals, ScheduleEnrollmentController.CalculateTotals): the same check, through
+-- DatabaseUtilities; the first exception becomes an RMRException, whose dates and hours it takes as values (a row
+-- checked with no multiplier in effect gives the schedule's date).
+CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateRMR"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criWeeklyHoursRegular" numeric DEFAULT NULL, "criWeeklyHoursVacation" numeric DEFAULT NULL,
+    "criUseCurrentDate" boolean DEFAULT NULL, "criTemp" boolean DEFAULT NULL)
+RETURNS TABLE ("ProviderType" text, "AgeBracket" text, "PaymentType" text, "CareTime" text, "RateType" text,
+    "RMREffectiveDate" timestamp, "RMRDescription" text, "ScheduleDetailID" integer, "ScheduleID" integer, "ProviderTypeID" integer,
+    "PaymentTypeID" integer, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric,
+    "RateTypeID" integer, "CareTimeCode" text, "Rate" numeric, "RMRDescriptionID" integer, "ScheduleEffectiveDate" timestamp,
+    "MultiplierEffectiveDate" timestamp, "RMRMultiplier" numeric, "BaseRMR" numeric, "MarketRate" numeric, "AboveRMR" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT v."ProviderType", v."AgeBracket", v."PaymentType", v."CareTime", v."RateType", v."RMREffectiveDate", v."RMRDescription",
+           v."ScheduleDetailID", v."ScheduleID", v."ProviderTypeID", v."PaymentTypeID", v."StartTime", v."StopTime",
+           coalesce(v."Hours", 0), coalesce(v."WeeklyHours", 0), v."RateTypeID", v."CareTimeCode", v."Rate", v."RMRDescriptionID",
+           v."ScheduleEffectiveDate", coalesce(v."MultiplierEffectiveDate", v."ScheduleEffectiveDate"), v."RMRMultiplier",
+           v."BaseRMR", v."MarketRate", v."AboveRMR"
+    FROM "Schedule_ValidateRMR"("criScheduleID", "criChildID", "criProviderID", "criProviderTypeID", "criStartDate", "criStopDate",
+        "criWeeklyHoursRegular", "criWeeklyHoursVacation", "criUseCurrentDate", "criTemp") v
 $$;
 
 -- ChildValidator.ValidateTermDateCascade (listed as unreached; the child update runs it): 0 with no termination
@@ -479,17 +537,17 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's
--- family's parents as contacts (ContactTypeID 1 primary, 2 secondary), with their phones.
+-- family's parents as contacts (ContactTypeID 1 primary, 2 secondary; ID -2 and -1, as FindFamilyContact reads them), with their phones.
 CREATE OR REPLACE FUNCTION "ChildEmergencyContact_lstContact"("criChildID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Name" text, "ContactTypeID" smallint, "ContactInfoTypeID" integer, "HomePhoneNumber" text,
     "HomePhoneAddSMS" smallint, "WorkPhoneNumber" text, "Extension" text, "WorkPhoneAddSMS" smallint, "CellPHoneNumber" text,
     "CellPhoneAddSMS" smallint)
 LANGUAGE sql STABLE AS $$
-    SELECT f."FamilyID", concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName"), 1::smallint, 1, f."PrimaryHomePhone", 0::smallint,
+    SELECT -2, concat_ws(' ', f."PrimaryFirstName", f."PrimaryLastName"), 1::smallint, 1, f."PrimaryHomePhone", 0::smallint,
            f."PrimaryWorkPhone", f."PrimaryWorkPhoneExtension", 0::smallint, f."PrimaryCellPhone", f."PrimaryAddSMS"::int::smallint
     FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID" WHERE c."ChildID" = "criChildID"
     UNION ALL
-    SELECT f."FamilyID", concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), 2::smallint, 1, f."SecondaryHomePhone", 0::smallint,
+    SELECT -1, concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), 2::smallint, 1, f."SecondaryHomePhone", 0::smallint,
            f."SecondaryWorkPhone", f."SecondaryWorkPhoneExtension", 0::smallint, f."SecondaryCellPhone", f."SecondaryAddSMS"::int::smallint
     FROM "tblChild" c JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     WHERE c."ChildID" = "criChildID" AND coalesce(f."SecondaryFirstName", f."SecondaryLastName") IS NOT NULL
@@ -951,4 +1009,38 @@ LANGUAGE sql AS $$
           AND coalesce(n."StartDate", '-infinity') <= coalesce(s."StopDate", 'infinity')
           AND coalesce(n."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'))
     WHERE s."ChildID" = "criChildID"
+$$;
+
+-- FamilyCaseNoteRepository.SendMessage (a family note saved with "send message"): the note's text is sent to the
+-- family communication it names (a phone number at its carrier's text gateway), kept as a text sent to the family
+-- (tblSMSSend, object type 0) by the user who last saved the note, and the note's LastSentDate becomes today.
+CREATE OR REPLACE FUNCTION "spSendNoteAsMessage"("crifamilyNoteID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    INSERT INTO "tblSMSSend" ("ObjectTypeID", "ObjectID", "Message", "UserID", "SendDate")
+    SELECT 0, n."FamilyID", n."Notes", coalesce(n."UpdateUserID", n."EntryUserID"), localtimestamp
+    FROM "tlnkFamilyNotes" n JOIN "tlnkFamilyCommunication" c ON c."FamilyCommunicationID" = n."FamilyCommunicationID"
+    WHERE n."FamilyNotesID" = "crifamilyNoteID";
+    UPDATE "tlnkFamilyNotes" n SET "LastSentDate" = current_date
+    WHERE n."FamilyNotesID" = "crifamilyNoteID" AND n."FamilyCommunicationID" IS NOT NULL;
+$$;
+
+-- FamilyNOARepository.ProviderOtherDocuments / participantOtherDocuments (a notice's ST1-10A form): the provider's
+-- (participant's) other documents linked to the notice (criAssigned 1), or the others, by name.
+CREATE OR REPLACE FUNCTION "ProviderOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpProviderOtherDocuments_ST110A"
+LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpProviderOtherDocuments_ST110A" d
+    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAProviderOtherDocuments_ST110A" l
+                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ProviderOtherDocumentsID" = d."ProviderOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ProviderOtherDocuments"
+$$;
+
+CREATE OR REPLACE FUNCTION "ParticipantOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpParticipantOtherDocuments_ST110A"
+LANGUAGE sql STABLE AS $$
+    SELECT d.* FROM "tlkpParticipantOtherDocuments_ST110A" d
+    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAParticipantOtherDocuments_ST110A" l
+                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ParticipantOtherDocumentsID" = d."ParticipantOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
+    ORDER BY d."ParticipantOtherDocuments"
 $$;

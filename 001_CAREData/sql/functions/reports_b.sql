@@ -84,21 +84,30 @@ $$;
 CREATE OR REPLACE FUNCTION "srptMealCount"("criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 1,
     "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
-RETURNS TABLE ("ProviderID" integer, "ClassroomID" integer, "ProviderName" text, "ClassName" text, "ChildName" text, "ReferralCount" bigint)
+RETURNS TABLE ("ProviderID" integer, "ClassroomID" integer, "ProviderName" text, "ClassName" text, "ChildName" text, "ChildID" integer,
+               "WeekStart" timestamp, "WeekStop" timestamp, "ChildStatus" text, "Image" bytea, "ReferralCount" bigint)
 LANGUAGE sql STABLE AS $$
-    SELECT x.*, count(*) OVER (PARTITION BY x."ProviderID", x."ClassroomID") FROM (
-        SELECT DISTINCT p."ProviderID", cl."ClassroomID", p."ProviderName", cl."ClassName", c."LastName" || ', ' || c."FirstName"
+    -- Each child scheduled in a classroom, once a week (Monday to Friday) of the dates that the schedule overlaps, with
+    -- the child's status of that week and the agency's logo (meal count sheets); the daily sheet counts the classroom's children of the week.
+    SELECT x.*, (SELECT st."ChildStatus" FROM "tlnkChildStatus" cs JOIN "tlkpChildStatus" st ON st."ChildStatusID" = cs."StatusID"
+                 WHERE cs."ChildID" = x."ChildID" AND coalesce(cs."StatusStartDate", x.ws) <= x.ws + interval '4 days' ORDER BY cs."StatusStartDate" DESC LIMIT 1),
+           (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
+           count(*) OVER (PARTITION BY x."ProviderID", x."ClassroomID", x.ws) FROM (
+        SELECT DISTINCT p."ProviderID", cl."ClassroomID", p."ProviderName", cl."ClassName", c."LastName" || ', ' || c."FirstName", c."ChildID",
+               w ws, w + interval '4 days'
         FROM "tblSchedule" s
         JOIN "tblChild" c ON c."ChildID" = s."ChildID"
         JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
+        CROSS JOIN generate_series(date_trunc('week', coalesce("criStartDate", "criStopDate", now())), coalesce("criStopDate", "criStartDate", now()), interval '1 week') w
         WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
           AND (coalesce("criAgencyOwnedCenter", 0) <> 1 OR p."AgencyOwnedCenter")
           AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
           AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
-          AND s."StartDate" <= coalesce("criStopDate", s."StartDate") AND coalesce(s."StopDate", "criStartDate") >= coalesce("criStartDate", s."StopDate")) x
-    ORDER BY 3, 4, 5
+          AND s."StartDate" <= coalesce("criStopDate", s."StartDate") AND coalesce(s."StopDate", "criStartDate") >= coalesce("criStartDate", s."StopDate")
+          AND s."StartDate" < w + interval '5 days' AND coalesce(s."StopDate", w) >= w) x
+    ORDER BY 3, 1, 7, 4, 5
 $$;
 
 -- Families (FamilyTermStatus / TerminationStatus): 0 active, 1 terminated as of the effective date, 2 both.
@@ -1478,7 +1487,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The columns of a certificate line (rptbCertificateLines and the certificate procedures that return its rows).
-DO $$ BEGIN
+DO $$ DECLARE a record; BEGIN
     IF to_regtype('"rptbCertificateLine"') IS NULL THEN
         CREATE TYPE "rptbCertificateLine" AS ("ScheduleDetailID" integer, "ScheduleID" integer, "ScheduleType" text, "RateBook" boolean, "Variable" boolean, "RateType" text,
             "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "TotalHours" numeric, "VarHours" text,
@@ -1494,8 +1503,13 @@ DO $$ BEGIN
             "ProviderPayeeLabelSpanish" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderAddress1" text, "ProviderAddress2" text,
             "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "SpecialistName" text, "SpecialistLastNameSort" text,
             "SpecialistFirstNameSort" text, "AgencyName" text, "Address1" text, "AgencyCSZ" text, "AgencyPhone" text, "Extension" text,
-            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text);
+            "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text, "ChildName" text, "ProgramName" text,
+            "FamilyFeeEffectiveDate" timestamp, "FaxNumber" text);
     END IF;
+    FOR a IN SELECT * FROM (VALUES (1, 'ChildName', 'text'), (2, 'ProgramName', 'text'), (3, 'FamilyFeeEffectiveDate', 'timestamp'), (4, 'FaxNumber', 'text')) v(i, n, t)
+             WHERE NOT EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = '"rptbCertificateLine"'::regclass AND attname = v.n) ORDER BY i LOOP
+        EXECUTE format('ALTER TYPE "rptbCertificateLine" ADD ATTRIBUTE %I %s', a.n, a.t);
+    END LOOP;
 END $$;
 
 -- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
@@ -1523,7 +1537,8 @@ LANGUAGE sql STABLE AS $$
            pr."Address1", pr."Address2", pr."City", pr."State", pr."ZipCode", sp."FirstName" || ' ' || sp."LastName", sp."LastName", sp."FirstName",
            a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Extension",
            (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = cert AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1),
-           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text
+           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text,
+           c."FirstName" || ' ' || c."LastName", p."ProgramName", h."FamilyFeeEffectiveDate", a."FaxNumber"
     FROM "tblSchedule" s
     JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     JOIN "tblChild" c ON c."ChildID" = s."ChildID"
@@ -1554,13 +1569,6 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
     ORDER BY CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
              x."ParentLastName", x."FamilyID", x."ProviderID", x."LastName", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
-$$;
-
--- A certificate's own lines (PrintCertificate).
-CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0)
-RETURNS SETOF "rptbCertificateLine"
-LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rptbCertificateLines"(NULL, 0, 0, 0, 0, "criCertificateID") x ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 
 -- A certificate's schedule lines of a payment type (the rates of each), its co-payments and its fixed fees (the lines
@@ -1596,3 +1604,190 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
     WHERE d."FixedFee" AND ("criEffectiveDate" IS NULL OR x."StopDate" IS NULL OR x."StopDate" >= "criEffectiveDate")
 $$;
+
+-- J125: the schedules a certificate prints: its own (tcertSchedule) with criCertificateID, else the schedules of the
+-- division, family, child and provider criteria (0 or none for all); with the certificate's effective date, notes, creation
+-- date and signature (the captured image, base64 in tcertCertificateImage).
+CREATE OR REPLACE FUNCTION "rptbCertificateSchedules"(cert double precision, div double precision, fam double precision,
+    kid double precision, prov double precision)
+RETURNS TABLE ("ScheduleID" integer, "CertificateID" integer, "EffectiveDate" timestamp, "Notes" text, "CreationDate" timestamp, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT s."ScheduleID", t."CertificateID", t."EffectiveDate", t."Notes", t."CreationDate",
+           (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = t."CertificateID" AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1)
+    FROM "tblSchedule" s
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    LEFT JOIN "tcertCertificate" t ON t."CertificateID" = cert
+    WHERE (coalesce(cert, 0) = 0 OR s."ScheduleID" IN (SELECT x."ScheduleID" FROM "tcertSchedule" x WHERE x."CertificateID" = cert))
+      AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
+      AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid)
+      AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+$$;
+
+-- The office of the agency that a notice's footer names by number (tblAgency's AgencyID), with its address on one line.
+CREATE OR REPLACE FUNCTION "rptbAgencyFooter"(n integer)
+RETURNS TABLE ("Location" text, "Phone" text, "FaxNumber" text, "Website" text, addr text)
+LANGUAGE sql STABLE AS $$
+    SELECT a."Location", a."Phone", a."FaxNumber", a."Website", concat_ws(', ', a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode")
+    FROM "tblAgency" a WHERE a."AgencyID" = n
+$$;
+
+-- The provider's notice that care ends: a line per schedule of the certificate, effective on the certificate's date
+-- (else the schedule's stop date).
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "FamilyID" integer,
+               "FamilyFirstName" text, "FamilyLastName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
+               "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "ProgramName" text, "ContractingTech" text,
+               "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyPhone" text, "AgencyFaxNumber" text, "LogoFile" text, "Image" bytea, "FooterAgency1_Location" text,
+               "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text,
+               "FooterAgency2_Telephone" text, "FooterAgency2_TelephoneFax" text, "FooterAgency2_Address" text, "FooterAgency5_Location" text,
+               "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text,
+               "FooterAgency6_Address" text)
+LANGUAGE sql STABLE AS $$
+    SELECT cs."CertificateID", s."ScheduleID", c."ChildID", c."FirstName", c."LastName", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName",
+           f."SecondaryFirstName", f."SecondaryLastName", p."ProviderID", p."ProviderName", ty."ProviderType", p."Address1", p."Address2", p."City",
+           p."State", p."ZipCode", coalesce(cs."EffectiveDate", s."StopDate"), cs."CreationDate", cs."Notes",
+           (("rptbScheduleProgram"(s."ScheduleID"))."ProgramName"), tech."FirstName" || ' ' || tech."LastName", fs."FirstName" || ' ' || fs."LastName",
+           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City", a."State", a."ZipCode", a."Phone", a."FaxNumber", a."LogoFile", cs."Image",
+           a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone", concat_ws(' / Fax ', a2."Phone", a2."FaxNumber"), a2.addr,
+           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr
+    FROM "rptbCertificateSchedules"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") cs
+    JOIN "tblSchedule" s ON s."ScheduleID" = cs."ScheduleID"
+    JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN "tlkpSpecialist" tech ON tech."SpecialistID" = p."ProviderSpecialistID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") fs ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    LEFT JOIN "rptbAgencyFooter"(1) a1 ON true LEFT JOIN "rptbAgencyFooter"(2) a2 ON true
+    LEFT JOIN "rptbAgencyFooter"(5) a5 ON true LEFT JOIN "rptbAgencyFooter"(6) a6 ON true
+    ORDER BY p."ProviderID", c."LastName", c."ChildID", s."ScheduleID"
+$$;
+
+-- A certificate's own lines (PrintCertificate); the criteria of the provider NOA screen narrow them.
+CREATE OR REPLACE FUNCTION "srptCertificate_Default"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "rptbCertificateLines"(NULL, "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
+$$;
+
+-- The columns of a certificate's regular and vacation lines side by side (the IxroTo layouts).
+DO $$ BEGIN
+    IF to_regtype('"rptbCertificateSideBySide"') IS NULL THEN
+        CREATE TYPE "rptbCertificateSideBySide" AS ("ScheduleID" integer, "ChildID" integer, "ChildName" text, "BirthDate" timestamp, "FamilyID" integer, "ParentName" text,
+            "ParentAddress" text, "HomePhone" text, "WorkPhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text,
+            "ProviderMailingAddress" text, "ProviderPhoneNumber" text, "ProviderType" text, "PayeeName" text, "StartDate" timestamp,
+            "StopDate" timestamp, "EffectiveDate" timestamp, "ProgramCode" text, "Memo" text, "SiblingDiscount" boolean, "FeeAmount" numeric,
+            "FeeDate" timestamp, "RegularScheduleDetailID" integer, "RegularRateType" text, "RegularWeeklyHours" numeric,
+            "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularVariable" boolean, "RegularSunday" boolean,
+            "RegularMonday" boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean,
+            "RegularSaturday" boolean, "VacationScheduleDetailID" integer, "VacationRateType" text, "VacationWeeklyHours" numeric,
+            "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric, "VacationVariable" boolean, "VacationSunday" boolean,
+            "VacationMonday" boolean, "VacationTuesday" boolean, "VacationWednesday" boolean, "VacationThursday" boolean,
+            "VacationFriday" boolean, "VacationSaturday" boolean, "SpecialistName" text, "SpecialistExtension" text, "AgencyName" text,
+            "AgencyAddress" text, "AgencyPhone" text, "Image" bytea, "AgencyRepImage" bytea);
+    END IF;
+END $$;
+
+-- IxroTo: a line per schedule and line number, the regular (payment type 01) and vacation (02) schedule lines side by side,
+-- each with its days, with the schedule's fixed fee of that number.
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_4CsRenroRio"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS SETOF "rptbCertificateSideBySide"
+LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT l.*, coalesce(pt."PaymentTypeCode", '01') = '02' vac,
+                      row_number() OVER (PARTITION BY l."ScheduleID", coalesce(pt."PaymentTypeCode", '01') = '02' ORDER BY l."ScheduleDetailID") n
+               FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") l
+               JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = l."ScheduleDetailID"
+               LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"),
+    fees AS (SELECT f.*, row_number() OVER (PARTITION BY f."ScheduleID" ORDER BY f."FeeDate", f."ScheduleFeeID") n FROM "tblScheduleFee" f),
+    lines AS (SELECT DISTINCT "ScheduleID", n FROM x)
+    SELECT s."ScheduleID", s."ChildID", s."ChildName", s."BirthDate", s."FamilyID", s."ParentName", s."ParentAddress", f."PrimaryHomePhone",
+           f."PrimaryWorkPhone", p."ProviderID", p."ProviderName", concat_ws(' ', p."Address1", p."Address2", p."City", p."State", p."ZipCode"),
+           concat_ws(' ', p."MailAddress1", p."MailAddress2", p."MailCity", p."MailState", p."MailZipCode"), p."Phone", s."ProviderType",
+           s."ProviderPayeeName", s."StartDate", s."StopDate", coalesce((SELECT t."EffectiveDate" FROM "tcertCertificate" t WHERE t."CertificateID" = "criCertificateID"),
+           "criEffectiveDate", s."StartDate"), s."ProgramCode", s."Memo", s."SiblingDiscount", fe."FeeAmount", fe."FeeDate",
+           r."ScheduleDetailID", r."RateType", r."TotalHours", r."FullTimeRate", r."PartTimeRate", r."Variable", r."Sunday", r."Monday", r."Tuesday",
+           r."Wednesday", r."Thursday", r."Friday", r."Saturday", v."ScheduleDetailID", v."RateType", v."TotalHours", v."FullTimeRate", v."PartTimeRate",
+           v."Variable", v."Sunday", v."Monday", v."Tuesday", v."Wednesday", v."Thursday", v."Friday", v."Saturday", s."SpecialistName", sp."Extension",
+           s."AgencyName", concat_ws(' ', s."Address1", s."AgencyCSZ"), s."AgencyPhone", s."Image", NULL::bytea
+    FROM lines l
+    JOIN LATERAL (SELECT * FROM x WHERE x."ScheduleID" = l."ScheduleID" ORDER BY x.vac, x.n LIMIT 1) s ON true
+    JOIN "tblFamily" f ON f."FamilyID" = s."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") fs ON true
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+    LEFT JOIN x r ON r."ScheduleID" = l."ScheduleID" AND r.n = l.n AND NOT r.vac
+    LEFT JOIN x v ON v."ScheduleID" = l."ScheduleID" AND v.n = l.n AND v.vac
+    LEFT JOIN fees fe ON fe."ScheduleID" = l."ScheduleID" AND fe.n = l.n
+    ORDER BY p."ProviderID", s."ChildID", l."ScheduleID", l.n
+$$;
+
+
+-- The columns of a certificate's line a day (the ELRATIA layouts).
+DO $$ BEGIN
+    IF to_regtype('"rptbCertificateDay"') IS NULL THEN
+        CREATE TYPE "rptbCertificateDay" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "BirthDate" timestamp,
+            "FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "SecondaryFirstName" text, "SecondaryLastName" text,
+            "FamilyAddress1" text, "FamilyAddress2" text, "ProviderID" integer, "ProviderName" text, "PayeeName" text, "ProviderType" text,
+            "ProviderAddress1" text, "ProviderAddress2" text, "ProviderMainCSZ" text, "MailAddress1" text, "MailAddress2" text,
+            "ProviderMailCSZ" text, "ProviderPhone" text, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean,
+            "WeekDay" text, "TimeInOut" text, "Hours" numeric, "Variable" boolean, "VariableHours" numeric, "ContractedHours" numeric,
+            "PaymentType" text, "Memo" text, "CertificateText" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
+            "Address2" text, "AgencyCSZ" text, "Phone" text, "Image" bytea);
+    END IF;
+END $$;
+
+-- ELRATIA: a line per day of each schedule line of the certificate (else of the criteria on the effective date), with
+-- its times in and out, its payment type and the certificate's texts; _All for the family certificates.
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA_CAREnet"("criCertificateID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
+    "criEffectiveDate" timestamp DEFAULT NULL)
+RETURNS SETOF "rptbCertificateDay"
+LANGUAGE sql STABLE AS $$
+    SELECT nullif("criCertificateID", 0)::int, x."ScheduleID", x."ChildID", x."FirstName", x."LastName", x."BirthDate", x."FamilyID",
+           f."PrimaryFirstName", f."PrimaryLastName", f."SecondaryFirstName", f."SecondaryLastName", f."Address1", f."Address2", p."ProviderID",
+           p."ProviderName", x."ProviderPayeeName", x."ProviderType", p."Address1", p."Address2", concat_ws(' ', p."City", p."State", p."ZipCode"),
+           p."MailAddress1", p."MailAddress2", concat_ws(' ', p."MailCity", p."MailState", p."MailZipCode"), p."Phone", x."StartDate", x."StopDate",
+           x."PayEnrolled", x."PayActual", to_char(date '2023-01-01' + g - 1, 'FMDay'),
+           to_char(x."StartTime", 'FMHH12:MI AM') || ' - ' || to_char(x."StopTime", 'FMHH12:MI AM'), x."Hours", x."Variable",
+           CASE WHEN x."Variable" THEN x."WeeklyHours" END, x."TotalHours", pt."PaymentType", x."Memo",
+           (SELECT string_agg(t."CertificateText", E'\n') FROM "srptCertificate_Text"(false) t), sp."FirstName", sp."LastName", a."Address1", a."Address2",
+           x."AgencyCSZ", x."AgencyPhone", NULL::bytea
+    FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
+    CROSS JOIN generate_series(1, 7) g
+    WHERE (g IN (1, 7)) = x."Weekend"
+    ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID", g
+$$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA_All"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
+    "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
+    "criUserID" double precision DEFAULT NULL)
+RETURNS SETOF "rptbCertificateDay"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_ELRATIA_CAREnet"(0, "criDivisionID", "criFamilyID", "criChildID", "criProviderID", "criEffectiveDate")
+$$;
+
+-- The family certificates in the IxroTo layout (a certificate's own, or the criteria on the effective date).
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_4CsRenroRio"("criCertificateID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL,
+    "criChildID" double precision DEFAULT NULL)
+RETURNS SETOF "rptbCertificateSideBySide"
+LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptCertificate_Default_4CsRenroRio"("criCertificateID", "criDivisionID", "criFamilyID", "criChildID", "criProviderID", "criEffectiveDate")
+$$;
+
