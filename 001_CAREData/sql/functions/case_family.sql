@@ -987,9 +987,9 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 CREATE OR REPLACE FUNCTION "srptFamilyNOA_TALREVAN_ST111_Children"("criNOAID" integer DEFAULT NULL)
-RETURNS TABLE ("FirstName" text, "LastName" text)
+RETURNS TABLE ("FirstName" text, "LastName" text, "ChildName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT k."FirstName", k."LastName" FROM "cf_NOAChildrenInCare"("criNOAID") k ORDER BY k."BirthDate" NULLS LAST, k."ChildID"
+    SELECT k."FirstName", k."LastName", k."FirstName" || ' ' || k."LastName" FROM "cf_NOAChildrenInCare"("criNOAID") k ORDER BY k."BirthDate" NULLS LAST, k."ChildID"
 $$;
 
 -- A termination form (TALREVAN or VALSATRO ST106) for a notice: made once, with its last day of service; the row's ID.

@@ -1732,10 +1732,6 @@ BEGIN
 END
 $$;
 
--- The agency's logo for the statement layouts that print it (the first agency's image).
-CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement_AgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
-    SELECT i."Image" FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
-$$;
 
 -- The receipt in the FENRONOR layout (J152, option FamilyFeeReceiptFormat 2): the standard receipt's rows with the
 -- provider the payment was for (the entered receipt's, else the posted ledger line's) and its tax ID.
@@ -2001,9 +1997,6 @@ LANGUAGE sql STABLE AS $$
     WHERE n."FamilyNOAID" = noa AND (NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = noa)
           OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x JOIN "tblSchedule" s ON s."ScheduleID" = x."ScheduleID" WHERE x."FamilyNOAID" = noa AND s."ChildID" = c."ChildID"))
     ORDER BY c."BirthDate"
-$$;
-CREATE OR REPLACE FUNCTION "srptFamilyNOA_TALREVAN_ST111_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
-    SELECT "ChildName" FROM "rptcFamilyNOAChildren"("criNOAID")
 $$;
 CREATE OR REPLACE FUNCTION "srptFamilyNOA_Default_ST112_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
     SELECT "ChildName" FROM "rptcFamilyNOAChildren"("criNOAID")
