@@ -282,6 +282,10 @@ Public Class ReportsCTests
         AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000", "5.0000", "Attended")
         Assert.Equal("125.5000,1500.0000,0.1250", Sql("SELECT concat_ws(',', ""SectionIIITotalRevenueTotal"", ""SectionIVTotalStaffCostCurrent"", ""SectionIVIndirectCostsPercentage"") " &
                      "FROM ""srptFENVARIO8501DORTANOR""('2026-03-01', '2026-03-31', 1, 1, 0, 0, " & Prov & ", 0, false, false)"))
+        ' The county layouts (FENVARIO8501Format 2 to 4) run the county procedures on the same rows.
+        For Each county In {"2", "3", "4"}
+            AssertPdf(WithOption("FENVARIO8501Format", county, Function() Fenvario("FENVARIO8501DORTANORReport", "DisplayReport", "0")), "42", "22")
+        Next
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FENVARIO8501DORTANORReport/DisplayReport", "DivisionID", "1",
                         "StartDate", "03/31/2026", "StopDate", "03/01/2026", "AgencyOwnedCenter", "1", "DataSource", "0"))
     End Sub
@@ -313,6 +317,7 @@ Public Class ReportsCTests
         SaveHeaderAndAccounting(controller, "SectionIIIHeadStartCurrent", "7.25")
         AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
         AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
+        AssertPdf(WithOption("FENVARIO9500Format", "2", Function() Fenvario(controller, "DisplayReport", "0")), "42", "22")
     End Sub
     ''' <summary>Sets a system option (made when missing) while a report runs, then puts it back (or removes it).</summary>
     Private Function WithOption(name As String, value As String, run As Func(Of String)) As String
@@ -349,5 +354,52 @@ Public Class ReportsCTests
         ' The SelvaVex summary (ReportFormat 1): the classroom's children in each half hour, 1 from 8:00 to 15:30.
         Assert.Equal("0,1,1,0", Sql("SELECT concat_ws(',', ""_730"", ""_800"", ""_1530"", ""_1600"") FROM ""srptHourlyChildCount_SelvaVex_Summary""(1, " & Prov &
                      ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+    <Fact>
+    Public Sub J160_NoticeLayoutsByTypeAndOption()
+        Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        ' The DALLAFEN default determination (ST110) prints the form's own fields, kept in its table.
+        Sql("INSERT INTO ""tlnkFamilyNOA_DALLAFEN_Default_ST110"" (""FamilyNOAID"", ""EnclosedCalWORKsAgreement"", ""RequestReffered"", ""RequestHandlerName"", " &
+            """RequestAdditionInformation"") VALUES (" & noa & ", false, true, 'Handler " & T & "', false)")
+        Dim flags = {"InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange", "DelinquentFee", "Referral",
+                     "Ineligibility", "ReqRcpt", "ReqChange", "Checklist"}
+        ' Notice type, the option that picks its layout, the option's value, the flag the notice carries.
+        Dim cases As New List(Of String())
+        For Each f In {"7", "2", "1", "6"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", f, "InitialApproval"}) : Next
+        For Each f In {"InitialApproval", "Change", "DelinquentFee", "Denied", "Recertification", "Terminated"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", "10", f}) : Next
+        For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "ReqRcpt", "ReqChange", "Checklist", "PaymentChange", "Referral", "Ineligibility"}
+            cases.Add({"2", "FamilyNOAFormatDALLAFEN", "8", f})
+        Next
+        For Each d In {"9", "5"}
+            For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "Determination", "PaymentChange", "Referral", "Ineligibility"}
+                cases.Add({"2", "FamilyNOAFormatDALLAFEN", d, f})
+            Next
+        Next
+        cases.AddRange({({"2", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"2", "FamilyNOAFormatDALLAFEN", "3", "Change"}),
+                        ({"3", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "9", "InitialApproval"}),
+                        ({"4", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}),
+                        ({"5", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"})})
+        For Each c In cases
+            Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = " & c(0) & ", " & String.Join(", ", flags.Select(Function(f) """" & f & """ = " & (f = c(3)).ToString())) &
+                " WHERE ""FamilyNOAID"" = " & noa)
+            Dim file = WithOption(c(1), c(2), Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()))
+            Assert.True(file.StartsWith("%PDF"), String.Join(" ", c) & ": " & file.Substring(0, Math.Min(300, file.Length)))
+            If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
+        Next
+    End Sub
+    <Fact>
+    Public Sub J160_BulkNoticesAndSignature()
+        ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.
+        Assert.Contains("name=""CalledFrom"" value=""ARAging""", Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging"))
+        AssertPdf(Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026",
+                       "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
+                       "GivenDate", "03/31/2026", "NOAText", "Owed " & T, "DelinquentFee", "true", "Mailed", "true"), "Pat Fam" & T, "Owed " & T)
+        Assert.Equal(1, CInt(Sql("SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & Fam & " AND ""NOAText"" = 'Owed " & T & "' AND ""DelinquentFee""")))
+        ' The signature is kept for the notice printed last in the session.
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1")
+        Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())
+        Assert.Contains("SaveSignature", Site.GetPage("/Reports/FamilyNOAReport/SignatureCriteriaForm"))
+        Assert.Contains("Success", Site.Post("/Reports/FamilyNOAReport/SaveSignature", "Signature", "data:image/png;base64,iVBORw0KGgo" & T))
+        Assert.Equal("data:image/png;base64,iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tlnkFamilyNOAImage"" WHERE ""FamilyNOAID"" = " & noa))
     End Sub
 End Class
