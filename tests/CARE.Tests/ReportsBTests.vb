@@ -10,14 +10,32 @@ Imports CAREData
 <Collection("Site")>
 Public Class ReportsBTests
     Private ReadOnly Site As SiteFixture
-    Private ReadOnly T As String = "b" & New String(Guid.NewGuid().ToString("N").Substring(0, 7).Select(Function(c) ChrW(AscW("a"c) + Convert.ToInt32(c.ToString(), 16))).ToArray())
-    Private ReadOnly Fam, Kid, Prov As Integer
+    ' The rows that the tests only read are made once for the class (each world takes an absence type, whose key is a byte);
+    ' a test that changes its rows makes a world of its own (Own).
+    Private Shared SharedTag As String
+    Private T As String
+    Private Fam, Kid, Prov As Integer
 
     Public Sub New(site As SiteFixture)
         Me.Site = site
+        If SharedTag Is Nothing Then
+            Own()
+            SharedTag = T
+        Else
+            Find(SharedTag)
+        End If
+    End Sub
+
+    Private Sub Own()
+        Dim tag = "b" & New String(Guid.NewGuid().ToString("N").Substring(0, 7).Select(Function(c) ChrW(AscW("a"c) + Convert.ToInt32(c.ToString(), 16))).ToArray())
         For Each dataFile In {"ReportsAData.sql", "ReportsBData.sql"}
-            Sql(File.ReadAllText(Path.Combine(site.Root, "tests", "CARE.Tests", dataFile)).Replace("__T__", T))
+            Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", dataFile)).Replace("__T__", tag))
         Next
+        Find(tag)
+    End Sub
+
+    Private Sub Find(tag As String)
+        T = tag
         Fam = Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
         Kid = Sql("SELECT ""ChildID"" FROM ""tblChild"" WHERE ""LastName"" = 'Kid" & T & "'")
         Prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'")
@@ -106,6 +124,7 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub J125_FamilyCertificatesInBothLayoutsAndTheSignature()
+        Own()
         For Each layout In {"1", "2"}
             AssertPdf(Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=" & layout),
                       "Kim Kid{T}|Pat Fam{T}|Payee {T}|P{T}|31.5000")
@@ -192,6 +211,7 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub EnrollmentCountsBeginningEntriesAndLefts()
+        Own()
         Sql("UPDATE ""tblSchedule"" SET ""StopDate"" = '2026-02-15' WHERE ""ChildID"" = " & Kid)
         Dim row = "SELECT ""{0}"" FROM ""srptEnrollmentActivity""(0, '{1}', '{2}', 0, 0, " & Prov & ")"
         ' Started 1 January: an entry in January, enrolled at the start of February and leaving in it.
@@ -212,6 +232,7 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub CD9608SummaryCountsTransfersAndSavings()
+        Own()
         Sql("UPDATE ""tblChild"" SET ""CD9608OnFile"" = true, ""CD9608Transfer"" = 1, ""CD9608EstimatedMonthlySavings"" = 321.5 WHERE ""ChildID"" = " & Kid)
         ' The family alone in a division of its own: served 1, transferred 1, remaining 0, the transfer's savings.
         Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
@@ -226,6 +247,7 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub FamilyCountCountsDistinctChildrenFamiliesAndProviders()
+        Own()
         ' A second schedule of the same child at another classroom of the provider still counts one child and one family.
         Sql("INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""StartDate"", ""StopDate"", ""PrimaryProvider"", ""IncludeInProjection"", " &
             """IncludeInFamilyFee"", ""PayFamily"", ""Related"", ""SiblingDiscount"", ""PayActual"", ""PayEnrolled"", ""Premium"", ""SpecialNeedsRMRMultiplier"", " &
