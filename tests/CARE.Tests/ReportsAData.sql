@@ -49,8 +49,11 @@ BEGIN
     INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "ProgramID", "Hours", "FullTimeRate",
         "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
     VALUES (sch, pt, prog, 8, 50, false, false, false, false, false, false, false, false);
-    INSERT INTO "tlkpAbsenceType" ("AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive")
-    VALUES ('Ill __T__', 'I__T__', true, false) RETURNING "AbsenceTypeID" INTO abt;
+    -- One absence type for every data set: its key is a byte, and each test loads this data.
+    abt := (SELECT "AbsenceTypeID" FROM "tlkpAbsenceType" WHERE "AbsenceType" = 'Ill' LIMIT 1);
+    IF abt IS NULL THEN
+        INSERT INTO "tlkpAbsenceType" ("AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive") VALUES ('Ill', 'I', true, false) RETURNING "AbsenceTypeID" INTO abt;
+    END IF;
     INSERT INTO "tblChildAbsence" ("AbsenceTypeID", "ChildID", "AbsenceStartDate", "AbsenceStopDate") VALUES (abt, kid, '2026-02-04', '2026-02-04');
     INSERT INTO "tblAttendance" ("ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "TotalHours", "PaymentTypeID", "Breakfast", "Lunch", "Snack", "Dinner")
     VALUES (kid, prov, cls, '2026-02-02', 8, pt, false, true, false, false) RETURNING "AttendanceID" INTO att;

@@ -126,7 +126,7 @@ Public Class ReportsATests
     <Fact>
     Public Sub J103_J104_AttendanceEnrollmentAndExceptions()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString()}
-        AssertPdf(Report("/Reports/AttendanceEnrollmentReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Ill " & T, "-3.0000")
+        AssertPdf(Report("/Reports/AttendanceEnrollmentReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Ill", "-3.0000")
         AssertPdf(Report("/Reports/AttendanceExceptionReport/DisplayReport", criteria.Concat({"ManualEntriesFrom", "1"}).ToArray()), "Kid" & T & ", Kim", "True")
     End Sub
 
@@ -134,7 +134,7 @@ Public Class ReportsATests
     Public Sub J105_AttendanceHistory()
         Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "02/28/2026"}
         AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "5.0000")
-        AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria), "08:00 AM-04:00 PM", "Ill " & T, "13.0000")
+        AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria), "08:00 AM-04:00 PM", "Ill", "13.0000")
     End Sub
 
     <Fact>

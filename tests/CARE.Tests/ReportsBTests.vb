@@ -75,7 +75,7 @@ Public Class ReportsBTests
     <InlineData("FamilyCorrespondenceReport/DisplayReport", "FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026", "Fam{T}, Pat|Called about {T}|Call {T}")>
     <InlineData("EnhancedReferralListingReport/DisplayReport", "Month=2&Year=2026", "Fam{T}|C{T}")>
     <InlineData("ChildAgingReport/DisplayReport", "DivisionID=1&ChildAge=4&StartDate=1/1/2026&StopDate=12/31/2026&FamilyTerminationStatus=2&ChildTerminationStatus=2", "Kim Kid{T}|3/1/2022")>
-    <InlineData("ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&AbsenceNumberFrom=1&AbsenceNumberTo=1&TerminationStatus=2", "Kim Kid{T}|Ill {T}|Sam Spec{T}")>
+    <InlineData("ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&AbsenceNumberFrom=1&AbsenceNumberTo=1&TerminationStatus=2", "Kim Kid{T}|Ill|Sam Spec{T}")>
     <InlineData("EveningWeekendSchedulesReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1", "Kid{T}, Kim|Provider {T}|Evening|31.5000")>
     <InlineData("ComplianceReport/DisplayReport", "DivisionID=1&SpecialistID=0&ComplianceType=1&ComplianceTaskID=0&CompletedStatus=2&SortBy=1", "Pat Fam{T}|Recertify {T}|Memo {T}")>
     <InlineData("ConsentForEmergencyMedicalTreatmentReport/DisplayReport", "DivisionID=1&AgencyOwnedCenter=0&FamilyID={Fam}&ScheduleDateFrom=1/1/2026&ScheduleDateTo=12/31/2026", "Provider {T}|Kim Kid{T}")>
@@ -195,7 +195,7 @@ Public Class ReportsBTests
     Public Sub J128_J134_AbsencesAndTheirDateChecks()
         ' The child attends 2 and 3 February and nothing after, so 4–13 February are eight scheduled days absent in a row.
         Dim criteria = "DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount="
-        AssertPdf(Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "8"), "Kid{T}, Kim|2/4/2026|2/13/2026|Ill {T}")
+        AssertPdf(Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "8"), "Kid{T}, Kim|2/4/2026|2/13/2026|Ill")
         Assert.DoesNotContain("Kid" & T, Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "9"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=1/1/2026"))
         Assert.Contains("You must enter a start date.", Report("/Reports/DailyMealCountReport/DisplayReport", "DivisionID=1&StopDate=2/6/2026"))
