@@ -177,7 +177,7 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
                   "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
         Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
-        Site.Post("/CaseManagement/FamilyNOA/Delete?familyID=" & id & "&ID=" & copyID)
+        Site.Post("/CaseManagement/FamilyNOA/Delete?parentId=" & id & "&familyID=" & id & "&ID=" & copyID)
         Assert.Equal(1, Regex.Matches(Site.GetPage("/CaseManagement/Family/NOA/" & id), Regex.Escape(text)).Count)
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub

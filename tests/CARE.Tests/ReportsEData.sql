@@ -13,7 +13,7 @@ DECLARE
     sch int := (SELECT "ScheduleID" FROM "tblSchedule" WHERE "ChildID" = kid);
     prov int := (SELECT "ProviderID" FROM "tblProvider" WHERE "ProviderName" = 'Provider __T__');
     pt int := (SELECT "PaymentTypeID" FROM "tlkpPaymentType" WHERE "PaymentType" = 'Care __T__');
-    rt int; ct int; ab int; ptp int; rmr int; rb int; rbd int; dd int; grp int; o1 int; o2 int;
+    rt int; ct int; ab int; ptp int; rmr int; rb int; rbd int; dd int; grp int; o1 int; o2 int; usr int;
     sd int := (SELECT coalesce(max("SchoolDistrictID"), 0) + 1 FROM "tlkpSchoolDistrict");
     k text[];
 BEGIN
@@ -62,8 +62,12 @@ BEGIN
     INSERT INTO "tlkpObject" ("ObjectID", "ObjectTypeID", "ObjectName", "ObjectAlias") SELECT max("ObjectID") + 1, 1, 'ObjA__T__', 'Object A __T__' FROM "tlkpObject" RETURNING "ObjectID" INTO o1;
     INSERT INTO "tlkpObject" ("ObjectID", "ObjectTypeID", "ObjectName", "ObjectAlias") SELECT max("ObjectID") + 1, 1, 'ObjB__T__', 'Object B __T__' FROM "tlkpObject" RETURNING "ObjectID" INTO o2;
     INSERT INTO "tlnkSecurity" ("GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (grp, o1, true, true, false, false), (grp, o2, true, false, false, false);
-    INSERT INTO "tlnkFamilySecurity" ("UserID", "FamilyID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (1, fam, true, false, false, false);
-    INSERT INTO "tlnkProviderSecurity" ("UserID", "ProviderID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (1, prov, true, true, false, false);
+    -- The restricted rights are a user's of their own (the administrator's would narrow the shared session's rights).
+    INSERT INTO "tlkpUser" ("FirstName", "LastName", "Logon", "PasswordDate", "PasswordExpirationDays", "ForcePasswordChange", "LoggedIn", "WLLoggedIn",
+        "DivisionAdmin", "CELDivisionID", "CELDivisionAdmin", "Inactive", "GroupID", "DivisionID")
+        VALUES ('Restricted', 'User __T__', 'r__T__', current_date, 0, false, false, false, false, 0, false, false, grp, 1) RETURNING "UserID" INTO usr;
+    INSERT INTO "tlnkFamilySecurity" ("UserID", "FamilyID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (usr, fam, true, false, false, false);
+    INSERT INTO "tlnkProviderSecurity" ("UserID", "ProviderID", "CanView", "CanAdd", "CanEdit", "CanDelete") VALUES (usr, prov, true, true, false, false);
     UPDATE "tblFamily" SET "PrimaryCellPhone" = '(555) ' || fam WHERE "FamilyID" = fam;
     INSERT INTO "tblSMSLog" ("MessageID", "UserID", "PhoneNumber", "Description", "DateSend", "Send", "StatusID")
         VALUES ('M__T__', 1, '555' || fam, 'Reminder __T__', '2026-02-03 09:00', true, 1);
