@@ -1008,7 +1008,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Queued payments the voucher export can't take: the provider has no APID, or the program no department, GL number
--- or cost center; each with what is missing.
+-- or cost center; each with what is missing (those columns read MISSING, as the TALREVAN layout marks them).
 CREATE OR REPLACE FUNCTION "spVoucherExport_PreVoucherError"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
     "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
     "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
@@ -1021,8 +1021,9 @@ RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "Provi
                "Department" text, "GLNumber" text, "CostCenter" text, "Error" text)
 LANGUAGE sql STABLE AS $$
     SELECT * FROM (
-        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", p."ProviderAPID", p."ProviderAPID" vc,
-               pr."Department", pr."GLNumber", pr."CostCenter",
+        SELECT DISTINCT q."ChildID", c."LastName" || ', ' || c."FirstName", q."ProviderID", p."ProviderName", coalesce(nullif(p."ProviderAPID", ''), 'MISSING'),
+               coalesce(nullif(p."ProviderAPID", ''), 'MISSING') vc, coalesce(nullif(pr."Department", ''), 'MISSING'),
+               coalesce(nullif(pr."GLNumber", ''), 'MISSING'), coalesce(nullif(pr."CostCenter", ''), 'MISSING'),
                concat_ws(', ', CASE WHEN coalesce(p."ProviderAPID", '') = '' THEN 'Missing provider APID' END,
                          CASE WHEN coalesce(pr."Department", '') = '' THEN 'Missing department' END,
                          CASE WHEN coalesce(pr."GLNumber", '') = '' THEN 'Missing GL number' END,
@@ -1570,4 +1571,672 @@ CREATE OR REPLACE FUNCTION "srptEssentialWorkerApplication_EmploymentSchoolHours
 RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean,
                "Thursday" boolean, "Friday" boolean, "Saturday" boolean) LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criPrintBlank", 0, "criParentTypeID")
+$$;
+
+-- Saves a family's 9600 application with its criteria (for signing and printing again by its report ID): the new ID.
+CREATE OR REPLACE FUNCTION "sinsMELRATIA9600Report"("criFamilyID" integer, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criApplicationType" smallint DEFAULT NULL, "criPrintAddress" smallint DEFAULT NULL, "criSectionVIIEligibilityStatus" smallint DEFAULT NULL,
+    "criExcludePrivateScheduleHours" boolean DEFAULT false, "criEntryUserID" integer DEFAULT NULL)
+RETURNS TABLE ("9600ReportID" integer) LANGUAGE sql AS $$
+    INSERT INTO "tbl9600Report" ("FamilyID", "EffectiveDate", "ApplicationType", "PrintAddress", "SectionVIIEligibilityStatus", "EntryUserID",
+                                 "EntryDate", "ExcludePrivateScheduleHours")
+    VALUES ("criFamilyID", "criEffectiveDate", "criApplicationType", "criPrintAddress", "criSectionVIIEligibilityStatus", "criEntryUserID",
+            now(), "criExcludePrivateScheduleHours")
+    RETURNING "9600ReportID"
+$$;
+
+-- spCalc option 2, the budget projection: the provider payment calculation (option 1) from the schedules (not the
+-- attendance) over the dates, of the schedule lines included in projections, kept in tblProjectionResult in place of
+-- the earlier projection of the same family, child, program, schedule and provider; the lines projected. The
+-- calculation runs under the negative of the user's ID, so that the user's own payment calculation stays as it was.
+CREATE OR REPLACE FUNCTION "spCalc_Projection"(fam integer, kid integer, prog integer, sch integer, prov integer, d1 timestamp, d2 timestamp,
+    usr integer, div integer, spec integer, grp integer)
+RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE
+    n integer;
+BEGIN
+    DELETE FROM "tblProjectionResult" r WHERE (coalesce(fam, 0) = 0 OR r."FamilyID" = fam) AND (coalesce(kid, 0) = 0 OR r."ChildID" = kid)
+        AND (coalesce(prog, 0) = 0 OR r."ProgramID" = prog) AND (coalesce(sch, 0) = 0 OR r."ScheduleID" = sch) AND (coalesce(prov, 0) = 0 OR r."ProviderID" = prov);
+    PERFORM "spCalc"("criOption" => 1, "criFamilyID" => fam, "criChildID" => kid, "criProgramID" => prog, "criScheduleID" => sch,
+        "criProviderID" => prov, "criStartDate" => d1, "criStopDate" => d2, "criUserID" => -usr, "criDivisionID" => div, "criUseAttendance" => false);
+    WITH moved AS (DELETE FROM "tblTimeSheetResult" r WHERE r."UserID" = -usr RETURNING r.*)
+    INSERT INTO "tblProjectionResult" ("UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ScheduleDetailID", "ProviderID", "StartDate",
+        "StopDate", "Rate", "Units", "Total")
+    SELECT usr, m."FamilyID", m."ChildID", m."ProgramID", m."ScheduleID", m."ScheduleDetailID", m."ProviderID", m."StartDate", m."StopDate",
+           m."Rate", m."Units", m."Total"
+    FROM moved m JOIN "tblSchedule" s ON s."ScheduleID" = m."ScheduleID"
+    WHERE s."IncludeInProjection" AND "rptbScheduleInProgram"(s."ScheduleID", 0, grp)
+      AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = m."FamilyID" AND x."SpecialistID" = spec));
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+-- The projection's progress: the schedules included in projections, those projected, the last one projected and
+-- its months. spCalc runs to its end within the request that started it, so it reads as done.
+CREATE OR REPLACE FUNCTION "Projection_CheckStatus"()
+RETURNS TABLE ("TotalRecordCount" integer, "CurrentRecord" integer, "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp,
+               "CurrentDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT count(*) FROM "tblSchedule" s WHERE s."IncludeInProjection")::int, (SELECT count(DISTINCT r."ScheduleID") FROM "tblProjectionResult" r)::int,
+           l."ScheduleID", l.s, l.e, now()::timestamp
+    FROM (SELECT 1) x
+    LEFT JOIN LATERAL (SELECT r."ScheduleID", min(r."StartDate") s, max(r."StopDate") e FROM "tblProjectionResult" r
+                       GROUP BY r."ScheduleID" ORDER BY max(r."ResultID") DESC LIMIT 1) l ON true
+$$;
+
+-- Cancelling a projection: none is left running (see above); the rows cancelled (none).
+CREATE OR REPLACE FUNCTION "sfrmProjectionCancel"("criCancelled" integer DEFAULT 1)
+RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT 0
+$$;
+
+-- The budget projection of the fiscal year (July to June) of the start date, a row a program, family and child: each
+-- month's payments (the ledger's, by the month of service, within the dates), the projection (spCalc option 2's
+-- results within the dates; Err marks a month that a schedule line was projected without a rate), the payments waiting
+-- in the queue for the pending dates, and the revised annual projection: what is paid or waiting, and the projection
+-- of the months that have neither.
+CREATE OR REPLACE FUNCTION "srptProjection"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
+    "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0, "criScheduleID" double precision DEFAULT 0,
+    "criProviderID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criPendingStartDate" timestamp DEFAULT NULL,
+    "criPendingStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ProgramName" text, "FamilyID" integer, "FamilyName" text, "ChildID" integer, "ChildName" text,
+               "JulActual" numeric, "AugActual" numeric, "SepActual" numeric, "OctActual" numeric, "NovActual" numeric, "DecActual" numeric, "JanActual" numeric, "FebActual" numeric, "MarActual" numeric, "AprActual" numeric, "MayActual" numeric, "JunActual" numeric, "TotalActual" numeric,
+               "JulErr" text, "AugErr" text, "SepErr" text, "OctErr" text, "NovErr" text, "DecErr" text, "JanErr" text, "FebErr" text, "MarErr" text, "AprErr" text, "MayErr" text, "JunErr" text,
+               "JulProj" numeric, "AugProj" numeric, "SepProj" numeric, "OctProj" numeric, "NovProj" numeric, "DecProj" numeric, "JanProj" numeric, "FebProj" numeric, "MarProj" numeric, "AprProj" numeric, "MayProj" numeric, "JunProj" numeric, "TotalProj" numeric,
+               "JulPending" numeric, "AugPending" numeric, "SepPending" numeric, "OctPending" numeric, "NovPending" numeric, "DecPending" numeric, "JanPending" numeric, "FebPending" numeric, "MarPending" numeric, "AprPending" numeric, "MayPending" numeric, "JunPending" numeric, "RevisedAnnualProjection" numeric, "OverallProgramCount" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH fy AS (SELECT make_date(extract(year FROM d)::int - (extract(month FROM d) < 7)::int, 7, 1) fs FROM (SELECT coalesce("criStartDate", now()) d) x),
+    amt AS (
+        SELECT 'A' k, l."ProgramID", l."FamilyID", l."ChildID", l."ScheduleID", l."ProviderID", l."StartDate", l."Total" t FROM "tblAPLedger" l
+        WHERE NOT l."Void" AND l."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+        UNION ALL
+        SELECT CASE WHEN r."Rate" = 0 THEN 'E' ELSE 'P' END, r."ProgramID", r."FamilyID", r."ChildID", r."ScheduleID", r."ProviderID", r."StartDate", r."Total"
+        FROM "tblProjectionResult" r WHERE r."StartDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
+        UNION ALL
+        SELECT 'Q', q."ProgramID", q."FamilyID", q."ChildID", q."ScheduleID", q."ProviderID", q."StartDate", q."Total" FROM "tblProviderPaymentQueue" q
+        WHERE q."StartDate" BETWEEN coalesce("criPendingStartDate", '-infinity') AND coalesce("criPendingStopDate", 'infinity')),
+    m AS (
+        SELECT a.k, a."ProgramID", a."FamilyID", a."ChildID", a.t, (extract(year FROM a."StartDate") * 12 + extract(month FROM a."StartDate")
+               - extract(year FROM fy.fs) * 12 - 6)::int i
+        FROM amt a CROSS JOIN fy JOIN "tblFamily" f ON f."FamilyID" = a."FamilyID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR a."FamilyID" = "criFamilyID")
+          AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR a."ProgramID" = "criProgramID")
+          AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = a."ProgramID"
+                                                              AND g."ProgramGroupID" = "criProgramGroupID"))
+          AND (coalesce("criScheduleID", 0) = 0 OR a."ScheduleID" = "criScheduleID") AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
+          AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = a."FamilyID"
+                                                            AND x."SpecialistID" = "criSpecialistID"))),
+    g AS (
+        SELECT c."ProgramID", c."FamilyID", c."ChildID", kk.k, n.i, coalesce(sum(m.t) FILTER (WHERE m.k = kk.k AND m.i = n.i), 0) v
+        FROM (SELECT DISTINCT m."ProgramID", m."FamilyID", m."ChildID" FROM m WHERE m.i BETWEEN 1 AND 12) c
+        CROSS JOIN unnest('{A,E,P,Q}'::text[]) kk(k) CROSS JOIN generate_series(1, 12) n(i)
+        LEFT JOIN m ON m."ProgramID" = c."ProgramID" AND m."FamilyID" = c."FamilyID" AND m."ChildID" = c."ChildID"
+        GROUP BY 1, 2, 3, 4, 5),
+    r AS (
+        SELECT g."ProgramID", g."FamilyID", g."ChildID", array_agg(v ORDER BY i) FILTER (WHERE k = 'A') a, array_agg(v ORDER BY i) FILTER (WHERE k = 'E') e,
+               array_agg(v ORDER BY i) FILTER (WHERE k = 'P') p, array_agg(v ORDER BY i) FILTER (WHERE k = 'Q') q
+        FROM g GROUP BY 1, 2, 3)
+    SELECT r."ProgramID", pg."ProgramName", r."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", r."ChildID",
+           c."LastName" || ', ' || c."FirstName",
+           a[1], a[2], a[3], a[4], a[5], a[6], a[7], a[8], a[9], a[10], a[11], a[12], (SELECT sum(x) FROM unnest(a) x),
+           CASE WHEN e[1] <> 0 THEN '*' END, CASE WHEN e[2] <> 0 THEN '*' END, CASE WHEN e[3] <> 0 THEN '*' END, CASE WHEN e[4] <>
+           0 THEN '*' END, CASE WHEN e[5] <> 0 THEN '*' END, CASE WHEN e[6] <> 0 THEN '*' END, CASE WHEN e[7] <> 0 THEN '*' END,
+           CASE WHEN e[8] <> 0 THEN '*' END, CASE WHEN e[9] <> 0 THEN '*' END, CASE WHEN e[10] <> 0 THEN '*' END, CASE WHEN e[11]
+           <> 0 THEN '*' END, CASE WHEN e[12] <> 0 THEN '*' END,
+           p[1], p[2], p[3], p[4], p[5], p[6], p[7], p[8], p[9], p[10], p[11], p[12], (SELECT sum(x) FROM unnest(p) x),
+           q[1], q[2], q[3], q[4], q[5], q[6], q[7], q[8], q[9], q[10], q[11], q[12],
+           (SELECT sum(CASE WHEN a[i] <> 0 OR q[i] <> 0 THEN a[i] + q[i] ELSE p[i] END) FROM generate_series(1, 12) i),
+           (SELECT count(DISTINCT x."ProgramID") FROM r x)
+    FROM r JOIN "tblProgram" pg ON pg."ProgramID" = r."ProgramID" JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" JOIN "tblChild" c ON c."ChildID" = r."ChildID"
+    ORDER BY 2, 1, 4, 3, 6, 5
+$$;
+
+-- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
+-- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
+-- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
+DO $$ BEGIN
+    IF to_regtype('"rptdNOASchedule"') IS NULL THEN
+        CREATE TYPE "rptdNOASchedule" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
+            "BirthDate" timestamp, "FamilyID" integer, "FamilyName" text, "FamilyFirstName" text, "FamilyLastName" text,
+            "SecondaryFamilyName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer,
+            "ProviderName" text, "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+            "ProviderState" text, "ProviderZipCode" text, "StartDate" timestamp, "StopDate" timestamp, "EffectiveDate" timestamp,
+            "CreationDate" timestamp, "Notes" text, "Memo" text, "ProgramName" text, "ProgramCode" text, "SpecialistName" text,
+            "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text,
+            "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean);
+    END IF;
+END $$;
+CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision)
+RETURNS SETOF "rptdNOASchedule"
+LANGUAGE sql STABLE AS $$
+    SELECT t."CertificateID", cs."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."FirstName", c."LastName", c."BirthDate",
+           f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryFirstName", f."PrimaryLastName",
+           nullif(concat_ws(' ', f."SecondaryFirstName", f."SecondaryLastName"), ''), f."SecondaryFirstName", f."SecondaryLastName",
+           p."ProviderID", p."ProviderName", ty."ProviderType", p."Address1", p."Address2", p."City", p."State", p."ZipCode",
+           cs."StartDate", cs."StopDate", t."EffectiveDate", t."CreationDate", t."Notes", cs."Memo", g."ProgramName", g."ProgramCode",
+           sp."FirstName" || ' ' || sp."LastName", (SELECT x."Phone" FROM "tlkpSpecialist" x WHERE x."SpecialistID" = sp."SpecialistID"),
+           a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State", a."ZipCode", a."Phone", a."FaxNumber",
+           (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
+           cs."WeeklyHoursRegular", cs."WeeklyHoursVacation", coalesce(t."Spanish", false)
+    FROM "tcertCertificate" t
+    JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID"
+    JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+    JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+    JOIN "tblProvider" p ON p."ProviderID" = cs."ProviderID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL (SELECT pr.* FROM "tblScheduleDetail" d JOIN "tblProgram" pr ON pr."ProgramID" = d."ProgramID"
+                       WHERE d."ScheduleID" = cs."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) g ON true
+    LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    WHERE t."CertificateID" = cert
+    ORDER BY p."ProviderName", c."LastName", c."FirstName", cs."ScheduleID"
+$$;
+
+-- A schedule's lines by weekday (DayID 1 Sunday to 7 Saturday: its days, else Monday to Friday, or Saturday and
+-- Sunday for a weekend line), regular or vacation (payment type 02), numbered in each; fixed fee lines are not days.
+CREATE OR REPLACE FUNCTION "rptdScheduleDays"(sch integer)
+RETURNS TABLE ("Vacation" boolean, "DayID" integer, "WeekDay" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric,
+               "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric, "Variable" boolean, "ScheduleDetailID" integer, "N" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT x.*, row_number() OVER (PARTITION BY x.vac ORDER BY x.g, x."StartTime") AS n FROM (
+        SELECT coalesce(pt."PaymentTypeCode" = '02', false) vac, g, to_char(date '2023-01-01' + g - 1, 'FMDay') wd, d."StartTime", d."StopTime",
+               d."Hours", rt."RateType", d."FullTimeRate", d."PartTimeRate", d."Variable", d."ScheduleDetailID"
+        FROM "tblScheduleDetail" d
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+        LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+        CROSS JOIN generate_series(1, 7) g
+        WHERE d."ScheduleID" = sch AND NOT d."FixedFee"
+          AND CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID")
+                   THEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID" AND dd."DayID" = g)
+                   ELSE (g IN (1, 7)) = d."Weekend" END) x
+$$;
+
+-- The notices' footers and headings: the location, phone, address (and website, fax) of agencies 1, 2, 5 and 6, and
+-- the first agency's logo file, name, phone and address.
+CREATE OR REPLACE FUNCTION "rptdAgencyFooters"()
+RETURNS TABLE ("FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text,
+               "FooterAgency2_Location" text, "FooterAgency2_Telephone" text, "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text,
+               "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text,
+               "FooterAgency6_Telephone" text, "FooterAgency6_Address" text, "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text,
+               "PlacerAgencyPhone" text, "PlacerAgencyAddress" text)
+LANGUAGE sql STABLE AS $$
+    WITH a AS (SELECT x.*, concat_ws(', ', x."Address1", x."City", x."State" || ' ' || x."ZipCode") addr FROM "tblAgency" x)
+    SELECT a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone", a2.addr, concat_ws(' / ', a2."Phone", a2."FaxNumber"),
+           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr, f."LogoFile", f."LogoFile", f."AgencyName", f."Phone", f.addr
+    FROM (SELECT 1) x
+    LEFT JOIN a a1 ON a1."AgencyID" = 1 LEFT JOIN a a2 ON a2."AgencyID" = 2 LEFT JOIN a a5 ON a5."AgencyID" = 5 LEFT JOIN a a6 ON a6."AgencyID" = 6
+    LEFT JOIN LATERAL (SELECT * FROM a ORDER BY a."AgencyID" LIMIT 1) f ON true
+$$;
+
+-- The columns of a notice of action's rows (srptProviderNOA and the certificate layouts that print the same rows).
+DO $$ BEGIN
+    IF to_regtype('"rptdNOALine"') IS NULL THEN
+        CREATE TYPE "rptdNOALine" AS ("CertificateID" integer, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "ProviderName" text,
+            "FamilyName" text, "SecondaryFamilyName" text, "ProviderID" integer, "FamilyID" integer, "ChildID" integer, "ProviderType" text,
+            "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
+            "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text, "PlacerNOANotes" text,
+            "SpecialistName" text, "ContractingTech" text, "SpecialistPhone" text, "AgencyName" text, "AgencyStreetAddress" text,
+            "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea,
+            "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "RegRateType" text, "RegFullTimeRate" numeric, "RegPartTimeRate" numeric,
+            "VacRateType" text, "VacFullTimeRate" numeric, "VacPartTimeRate" numeric, "RegularWeekDay" text, "RegularStartTime" timestamp,
+            "RegularStopTime" timestamp, "Day of Week" text, "StarTime" timestamp, "VacationWeekDay" text, "VacationStartTime" timestamp,
+            "VacationStopTime" timestamp, "FeeDescription" text, "FeeDate" timestamp, "FeeAmount" numeric, "FixedFeeType" text,
+            "FeeTotal" numeric, "NoFixedFees" boolean, "FooterAgency1_Location" text, "FooterAgency1_Telephone" text,
+            "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text, "FooterAgency2_Telephone" text,
+            "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text, "FooterAgency5_Telephone" text,
+            "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text,
+            "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text, "PlacerAgencyAddress" text,
+            "Memo" text, "ProgramCode" text, "BirthDate" timestamp);
+    END IF;
+END $$;
+
+-- The provider's notice of action for a certificate: each schedule's regular and vacation days side by side (a row a
+-- day, times and the first line's rate type and rates), its fees (tblScheduleFee) on the same rows and their total.
+CREATE OR REPLACE FUNCTION "srptProviderNOA"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdNOALine"
+LANGUAGE sql STABLE AS $$
+    SELECT n."CertificateID", n."ChildName", n."StartDate", n."StopDate", n."ScheduleID", n."ProviderName", n."FamilyName", n."SecondaryFamilyName",
+           n."ProviderID", n."FamilyID", n."ChildID", n."ProviderType", n."ProviderAddress1", n."ProviderAddress2", n."ProviderCity", n."ProviderState",
+           n."ProviderZipCode", n."ProgramName", n."EffectiveDate", n."CreationDate", n."Notes", n."Notes", n."SpecialistName", n."SpecialistName",
+           n."SpecialistPhone", n."AgencyName", n."AgencyStreetAddress", n."AgencyCityState", n."AgencyZipCode", n."AgencyPhone", n."AgencyFaxNumber",
+           n."Image", n."RegWeeklyHours", n."VacWeeklyHours", r1."RateType", r1."FullTimeRate", r1."PartTimeRate", v1."RateType", v1."FullTimeRate",
+           v1."PartTimeRate", r."WeekDay", r."StartTime", r."StopTime", r."WeekDay", r."StartTime", v."WeekDay", v."StartTime", v."StopTime",
+           fe."FeeDescription", fe."FeeDate", fe."FeeAmount", fe."FixedFeeType", tot.total, tot.k = 0, ft.*, n."Memo", n."ProgramCode", n."BirthDate"
+    FROM "rptdNOA"("criCertificateID") n
+    CROSS JOIN "rptdAgencyFooters"() ft
+    CROSS JOIN LATERAL (SELECT sum(x."FeeAmount") total, count(*) k FROM "tblScheduleFee" x WHERE x."ScheduleID" = n."ScheduleID") tot
+    CROSS JOIN LATERAL generate_series(1, greatest(1, tot.k, (SELECT max(d."N") FROM "rptdScheduleDays"(n."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r1 ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v1 ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"(n."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    LEFT JOIN LATERAL (SELECT x."FeeDescription", x."FeeDate", x."FeeAmount", t."FixedFeeType" FROM "tblScheduleFee" x
+                       LEFT JOIN "tlkpFixedFeeType" t ON t."FixedFeeTypeID" = x."FixedFeeTypeID"
+                       WHERE x."ScheduleID" = n."ScheduleID" ORDER BY x."FeeDate", x."ScheduleFeeID" OFFSET i - 1 LIMIT 1) fe ON true
+    ORDER BY n."ProviderName", n."ChildName", n."ScheduleID", i
+$$;
+
+-- The provider's notice of termination for a certificate: a row a schedule (child) ended.
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_CARENET"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text, "FamilyID" integer, "FamilyFirstName" text,
+               "FamilyLastName" text, "SecondaryFamilyFirstName" text, "SecondaryFamilyLastName" text, "ProviderID" integer, "ProviderName" text,
+               "ProviderType" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "ProgramName" text, "EffectiveDate" timestamp, "CreationDate" timestamp, "Notes" text,
+               "SpecialistName" text, "ContractingTech" text, "AgencyName" text, "AgencyAddress" text, "AgencyCity" text, "AgencyState" text,
+               "AgencyZipCode" text, "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "FooterAgency1_Location" text,
+               "FooterAgency1_Telephone" text, "FooterAgency1_Address" text, "FooterAgency1_Website" text, "FooterAgency2_Location" text,
+               "FooterAgency2_Telephone" text, "FooterAgency2_Address" text, "FooterAgency2_TelephoneFax" text, "FooterAgency5_Location" text,
+               "FooterAgency5_Telephone" text, "FooterAgency5_Address" text, "FooterAgency6_Location" text, "FooterAgency6_Telephone" text,
+               "FooterAgency6_Address" text, "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text, "PlacerAgencyPhone" text,
+               "PlacerAgencyAddress" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n."CertificateID", n."ChildID", n."ChildFirstName", n."ChildLastName", n."FamilyID", n."FamilyFirstName", n."FamilyLastName",
+           n."SecondaryFamilyFirstName", n."SecondaryFamilyLastName", n."ProviderID", n."ProviderName", n."ProviderType", n."ProviderAddress1",
+           n."ProviderAddress2", n."ProviderCity", n."ProviderState", n."ProviderZipCode", n."ProgramName", n."EffectiveDate", n."CreationDate",
+           n."Notes", n."SpecialistName", n."SpecialistName", n."AgencyName", a."Address1", a."City", a."State", a."ZipCode", n."AgencyPhone",
+           n."AgencyFaxNumber", n."Image", ft.*
+    FROM "rptdNOA"("criCertificateID") n
+    CROSS JOIN "rptdAgencyFooters"() ft
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    ORDER BY n."ProviderName", n."ChildLastName", n."ChildFirstName"
+$$;
+
+-- The provider's request for documentation of a certificate: a row a required document (tlnkProviderNOARequiredDocument)
+-- for each of its schedules.
+CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ProviderRequiredDocument" text, "EffectiveDate" timestamp, "ScheduleID" integer, "ProviderName" text, "ProviderID" integer,
+               "FamilyID" integer, "ChildID" integer, "ProviderType" text, "SpecialistName" text, "Notes" text, "ChildName" text, "FamilyName" text,
+               "AgencyName" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text,
+               "ProviderZipCode" text, "AgencyStreetAddress" text, "AgencyCityState" text, "AgencyZipCode" text, "AgencyPhone" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT d."ProviderRequiredDocument", n."EffectiveDate", n."ScheduleID", n."ProviderName", n."ProviderID", n."FamilyID", n."ChildID", n."ProviderType",
+           n."SpecialistName", n."Notes", n."ChildName", n."FamilyName", n."AgencyName", n."ProviderAddress1", n."ProviderAddress2", n."ProviderCity",
+           n."ProviderState", n."ProviderZipCode", n."AgencyStreetAddress", n."AgencyCityState", n."AgencyZipCode", n."AgencyPhone", n."Image"
+    FROM "rptdNOA"("criCertificateID") n
+    JOIN "tlnkProviderNOARequiredDocument" r ON r."CertificateID" = n."CertificateID"
+    JOIN "tlkpProviderRequiredDocument" d ON d."ProviderRequiredDocumentID" = r."ProviderRequiredDocumentID"
+    ORDER BY n."ProviderName", n."ChildName", d."ProviderRequiredDocument"
+$$;
+
+-- Notices in bulk (type 0 notices of action: the schedules in force on the effective date; type 1 terminations: the
+-- schedules that end on it) of the division, family, child and provider: a certificate each (with IncludeAllChildren,
+-- one for each family's children at a provider), saved as InsertCertificate saves one, in Spanish where the provider
+-- speaks Spanish; the certificates.
+CREATE OR REPLACE FUNCTION "sinsCertificate_Bulk"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" smallint DEFAULT 0,
+    "criPrintAddress" smallint DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
+RETURNS TABLE ("CertificateID" integer, "Spanish" boolean)
+LANGUAGE sql AS $$
+    WITH s AS (
+        SELECT DISTINCT ON (CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END)
+               s."ScheduleID", p."SpanishSpeaking", p."ProviderName", c."LastName", c."FirstName"
+        FROM "tblSchedule" s JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
+          AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
+          AND CASE WHEN "criTypeID" = 1 THEN s."StopDate"::date = "criEffectiveDate"::date
+                   ELSE s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate" END
+        ORDER BY CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END, s."ScheduleID")
+    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID", "criPrintAddress", s."SpanishSpeaking", false,
+                               "criIncludeAllChildren", "criUserID"), s."SpanishSpeaking"
+    FROM s ORDER BY s."ProviderName", s."LastName", s."FirstName"
+$$;
+
+-- A notice's rates: each line of the certificate's schedules at its full-time and part-time rate (care times 1 and 2).
+CREATE OR REPLACE FUNCTION "srptProviderNOA_subOtherRates"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RateType" text, "CareTime" text, "PaymentType" text, "Description" text, "Rate" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT rt."RateType", ct."CareTime", pt."PaymentType", g."ProgramName", CASE ct."CareTimeID" WHEN 1 THEN d."FullTimeRate" ELSE d."PartTimeRate" END
+    FROM "tcertSchedule" cs
+    JOIN "tblScheduleDetail" d ON d."ScheduleID" = cs."ScheduleID"
+    JOIN "tlkpCareTime" ct ON ct."CareTimeID" IN (1, 2)
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
+    LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
+    LEFT JOIN "tblProgram" g ON g."ProgramID" = d."ProgramID"
+    WHERE cs."CertificateID" = "criCertificateID" AND CASE ct."CareTimeID" WHEN 1 THEN d."FullTimeRate" ELSE d."PartTimeRate" END IS NOT NULL
+    ORDER BY d."ScheduleDetailID", ct."CareTimeID"
+$$;
+
+-- The children of a termination notice.
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_Placer_Children"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT n."ChildName" FROM "rptdNOA"("criCertificateID") n ORDER BY n."ChildLastName", n."ChildFirstName"
+$$;
+
+CREATE OR REPLACE FUNCTION "srptProviderNOATerm_GARNOBEX_Children"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT * FROM "srptProviderNOATerm_Placer_Children"("criCertificateID")
+$$;
+
+-- The regional market rate (full time) of the certificate's first line, for the child's age on the effective date.
+CREATE OR REPLACE FUNCTION "srptCertificate_TALREVAN_RMR"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RMR" text, "RMRSpanish" text) LANGUAGE sql STABLE AS $$
+    SELECT to_char(r, 'FM$999,990.00'), to_char(r, 'FM$999,990.00') FROM (
+        SELECT "ppRMR"(d."ProgramID", cs."ProviderID", 1, coalesce(d."RateTypeID", 2), "ppAge"(c."BirthDate", t."EffectiveDate"), t."EffectiveDate") r
+        FROM "tcertCertificate" t JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID" JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
+        JOIN "tblScheduleDetail" d ON d."ScheduleID" = cs."ScheduleID"
+        WHERE t."CertificateID" = "criCertificateID" ORDER BY d."ScheduleDetailID" LIMIT 1) x
+$$;
+
+-- Certificate layouts that print a notice's rows, and those that print the certificate lines (with the agency's fax).
+CREATE OR REPLACE FUNCTION "srptCertificate_TALREVAN_CAREnet"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdNOALine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptProviderNOA"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_AldeRo"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdNOALine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptProviderNOA"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_CombinedSchedule"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptbCertificateLine" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptCertificate_Default"("criCertificateID") $$;
+
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Bananas"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("RateBook" boolean, "Dinner" boolean, "SeverelyHandicapped" boolean, "Evening" boolean, "Saturday" boolean, "Variable"
+               boolean, "RateType" text, "StartTime" timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "FullTimeRate"
+               numeric, "PartTimeRate" numeric, "FullTimeCoPay" numeric, "PartTimeCoPay" numeric, "ProgramCode" text, "ScheduleDetailID"
+               integer, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean,
+               "Weekend" boolean, "SpecialNeeds" boolean, "ExceptionalNeeds" boolean, "Breakfast" boolean, "Lunch" boolean, "Snack" boolean,
+               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ScheduleType" text, "TotalHours" numeric,
+               "ProviderID" integer, "ProviderPayeeName" text, "Memo" text, "FeeAmount" numeric, "ProviderType" text, "FeeDate" timestamp,
+               "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR" boolean, "NonZeroCoPay" boolean, "PayEnrolled" boolean,
+               "PayActual" boolean, "PaidByParent" boolean, "SiblingDiscount" boolean, "ScheduleID" integer, "ParentAddress" text, "ChildID"
+               integer, "BirthDate" timestamp, "FamilyID" integer, "StartDate" timestamp, "StopDate" timestamp, "FullTimeFee" numeric,
+               "PartTimeFee" numeric, "Barcode" text, "AgencyPhone" text, "Extension" text, "ParentName" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Image" bytea, "FamilyFeeType"
+               smallint, "ProviderPayeeLabelSpanish" text, "FaxNumber" text, "ChildName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."RateBook", x."Dinner", x."SeverelyHandicapped", x."Evening", x."Saturday", x."Variable", x."RateType", x."StartTime",
+           x."StopTime", x."Hours", x."WeeklyHours", x."FullTimeRate", x."PartTimeRate", x."FullTimeCoPay", x."PartTimeCoPay",
+           x."ProgramCode", x."ScheduleDetailID", x."Sunday", x."Monday", x."Tuesday", x."Wednesday", x."Thursday", x."Friday", x."Weekend",
+           x."SpecialNeeds", x."ExceptionalNeeds", x."Breakfast", x."Lunch", x."Snack", x."AgencyName", x."Address1", x."AgencyCSZ",
+           x."SpecialistName", x."ScheduleType", x."TotalHours", x."ProviderID", x."ProviderPayeeName", x."Memo", x."FeeAmount",
+           x."ProviderType", x."FeeDate", x."ProviderTypeID", x."ProviderPayeeLabel", x."AboveRMR", x."NonZeroCoPay", x."PayEnrolled",
+           x."PayActual", x."PaidByParent", x."SiblingDiscount", x."ScheduleID", x."ParentAddress", x."ChildID", x."BirthDate",
+           x."FamilyID", x."StartDate", x."StopDate", x."FullTimeFee", x."PartTimeFee", x."Barcode", x."AgencyPhone", x."Extension",
+           x."ParentName", x."ProviderAddress1", x."ProviderAddress2", x."ProviderCity", x."ProviderState", x."ProviderZipCode", x."Image",
+           x."FamilyFeeType", x."ProviderPayeeLabelSpanish", a."FaxNumber", x."ChildName"
+    FROM "srptCertificate_Default"("criCertificateID") x LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+$$;
+
+-- J209, the certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
+-- provider type, the first agency, the specialist, the income record and family fee (the fee schedule of the family's size
+-- and income) on the effective date, the first fee, the certificate's signature and the first line (regular, else vacation).
+CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision)
+RETURNS TABLE (n "rptdNOASchedule", f "tblFamily", p "tblProvider", s "tblSchedule", ty "tlkpProviderType", a "tblAgency", sp "tlkpSpecialist",
+               h "tblFamilyIncomeFeeHistory", "FTFee" numeric, "PTFee" numeric, "FeeRateTypeCode" text, fe "tblScheduleFee",
+               ci "tcertCertificateImage", d1 "tblScheduleDetail")
+LANGUAGE sql STABLE AS $$
+    SELECT n, f, p, s, ty, (SELECT x FROM "tblAgency" x ORDER BY x."AgencyID" LIMIT 1),
+           (SELECT x FROM "rptbSpecialist"(f."FamilyID") y JOIN "tlkpSpecialist" x ON x."SpecialistID" = y."SpecialistID"), h,
+           fee."FTFee", fee."PTFee", fee."RateTypeCode",
+           (SELECT x FROM "tblScheduleFee" x WHERE x."ScheduleID" = n."ScheduleID" ORDER BY x."FeeDate", x."ScheduleFeeID" LIMIT 1),
+           (SELECT x FROM "tcertCertificateImage" x WHERE x."CertificateID" = n."CertificateID" ORDER BY x."CertificateImageID" DESC LIMIT 1),
+           (SELECT x FROM "tblScheduleDetail" x JOIN "rptdScheduleDays"(n."ScheduleID") d ON d."ScheduleDetailID" = x."ScheduleDetailID"
+            ORDER BY d."Vacation", d."N" LIMIT 1)
+    FROM "rptdNOA"(cert) n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID" JOIN "tblSchedule" s ON s."ScheduleID" = n."ScheduleID"
+    LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
+    LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", n."EffectiveDate") h ON true
+    LEFT JOIN LATERAL (SELECT x."FTFee", x."PTFee", t."RateTypeCode" FROM "tsysFamilyFee" x LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = x."RateTypeID"
+                       WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0) AND x."EffectiveDate" <= n."EffectiveDate"
+                       ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
+$$;
+
+-- J209, a certificate's heading: each schedule with its family fee (the fee schedule of the family's size and income) (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_Dratarex"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ProgramName" text, "ProviderID" integer,
+               "ProviderPayeeName" text, "Memo" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR"
+               boolean, "NonZeroCoPay" boolean, "SiblingDiscount" boolean, "ScheduleID" integer, "ParentName" text, "ParentAddress" text,
+               "ChildName" text, "ChildID" integer, "BirthDate" timestamp, "FamilyID" integer, "StartDate" timestamp, "StopDate" timestamp,
+               "FullTimeFee" numeric, "PartTimeFee" numeric, "FamilyFeeEffectiveDate" timestamp, "AgencyPhone" text, "Extension" text,
+               "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Image"
+               bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."AgencyName", (b.a)."Address1", (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.n)."SpecialistName", (b.n)."ProgramName",
+           (b.n)."ProviderID", coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."Memo", (b.n)."ProviderType", (b.p)."ProviderTypeID", 'Provider',
+           coalesce((b.d1)."FullTimeRate" > "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, coalesce((b.d1)."RateTypeID", 2), "ppAge"((b.n)."BirthDate",
+           (b.n)."EffectiveDate"), (b.n)."EffectiveDate"), false), coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR coalesce((b.d1)."PartTimeCoPay", 0) <> 0,
+           (b.s)."SiblingDiscount", (b.n)."ScheduleID", (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."ChildName", (b.n)."ChildID",
+           (b.n)."BirthDate", (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate", b."FTFee", b."PTFee", (b.h)."EffectiveDate", (b.a)."Phone", (b.a)."Extension",
+           (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
+    "criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT NULL,
+    "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criSortOption" double precision DEFAULT NULL)
+RETURNS TABLE ("RegularPayActualEnrolled" text, "RegularWeekDay" text, "RegularStartTime" timestamp, "RegularStopTime" timestamp,
+               "RegularHours" numeric, "RegularRateType" text, "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric,
+               "RegularVariable" boolean, "VacationWeekDay" text, "VacationStartTime" timestamp, "VacationStopTime" timestamp,
+               "VacationHours" numeric, "VacationRateType" text, "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric,
+               "VacationVariable" boolean, "RegularFullTimeCoPay" numeric, "ProviderID" integer, "Memo" text, "ProviderType" text,
+               "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR" boolean, "NonZeroCoPay" boolean, "SiblingDiscount" boolean,
+               "FeeAmount" numeric, "FeeDate" timestamp, "PaidByAgency" boolean, "PaidByParent" boolean, "SpecialistLastNameSort" text,
+               "SpecialistFirstNameSort" text, "ParentLastNameSort" text, "ParentFirstNameSort" text, "ProviderPayeeName" text, "GroupID"
+               integer, "ChildID" integer, "BirthDate" timestamp, "RegularPartTimeCoPay" numeric, "VacationFullTimeCoPay" numeric,
+               "VacationPartTimeCoPay" numeric, "VacationPayActualEnrolled" text, "RegularVacationID" integer, "ProgramName" text,
+               "AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ParentAddress" text, "FamilyID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "AgencyPhone" text, "Extension" text, "ProviderAddress1" text,
+               "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ParentFirstName" text,
+               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN r."DayID" IS NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, r."WeekDay",
+           r."StartTime", r."StopTime", r."Hours", r."RateType", r."FullTimeRate", r."PartTimeRate", r."Variable", v."WeekDay",
+           v."StartTime", v."StopTime", v."Hours", v."RateType", v."FullTimeRate", v."PartTimeRate", v."Variable", (SELECT x."FullTimeCoPay"
+           FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = r."ScheduleDetailID"), (b.n)."ProviderID", (b.n)."Memo", (b.n)."ProviderType",
+           (b.p)."ProviderTypeID", 'Provider', coalesce((b.d1)."FullTimeRate" > "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, coalesce((b.d1)."RateTypeID",
+           2), "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate"), false), coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR
+           coalesce((b.d1)."PartTimeCoPay", 0) <> 0, (b.s)."SiblingDiscount", (b.fe)."FeeAmount", (b.fe)."FeeDate", NOT (b.s)."PayFamily", (b.s)."PayFamily",
+           (b.sp)."LastName", (b.sp)."FirstName", (b.f)."PrimaryLastName", (b.f)."PrimaryFirstName", coalesce((b.p)."PayeeName", (b.p)."ProviderName"),
+           (b.n)."FamilyID", (b.n)."ChildID", (b.n)."BirthDate", (SELECT x."PartTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" =
+           r."ScheduleDetailID"), (SELECT x."FullTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = v."ScheduleDetailID"),
+           (SELECT x."PartTimeCoPay" FROM "tblScheduleDetail" x WHERE x."ScheduleDetailID" = v."ScheduleDetailID"), CASE WHEN v."DayID" IS
+           NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, CASE WHEN r."DayID" IS NULL AND
+           v."DayID" IS NOT NULL THEN 2 ELSE 1 END, (b.n)."ProgramName", (b.a)."AgencyName", (b.a)."Address1", (b.a)."City" || ', ' || (b.a)."State" || ' ' ||
+           (b.a)."ZipCode", (b.n)."SpecialistName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate",
+           (b.n)."ScheduleID", b."FTFee", b."PTFee", (b.h)."EffectiveDate", b."FeeRateTypeCode", (b.a)."Phone", (b.a)."Extension", (b.n)."ProviderAddress1",
+           (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
+           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- The columns of the certificate layout of format 6 (certificate type 6 and 12, and the family certificate of format 4).
+DO $$ BEGIN
+    IF to_regtype('"rptdCertificateLayout6"') IS NULL THEN
+        CREATE TYPE "rptdCertificateLayout6" AS ("VacationVariable" boolean, "VacationSaturday" boolean, "RegularSaturday" boolean, "RegularVariable" boolean, "RegularRateType"
+            text, "RegularWeeklyHours" numeric, "RegularFullTimeRate" numeric, "RegularPartTimeRate" numeric, "RegularScheduleDetailID"
+            integer, "VacationRateType" text, "VacationWeeklyHours" numeric, "VacationFullTimeRate" numeric, "VacationPartTimeRate" numeric,
+            "VacationScheduleDetailID" integer, "VacationSunday" boolean, "VacationMonday" boolean, "VacationTuesday" boolean,
+            "VacationWednesday" boolean, "VacationThursday" boolean, "VacationFriday" boolean, "RegularSunday" boolean, "RegularMonday"
+            boolean, "RegularTuesday" boolean, "RegularWednesday" boolean, "RegularThursday" boolean, "RegularFriday" boolean, "AgencyName"
+            text, "AgencyPhone" text, "AgencyAddress" text, "SpecialistName" text, "SpecialistExtension" text, "ScheduleID" integer,
+            "ChildName" text, "ChildID" integer, "BirthDate" timestamp, "ProgramCode" text, "FeeAmount" numeric, "FeeDate" timestamp, "Memo"
+            text, "SiblingDiscount" boolean, "FamilyID" integer, "ParentName" text, "ParentAddress" text, "StartDate" timestamp, "StopDate"
+            timestamp, "HomePhone" text, "ProviderID" integer, "ProviderName" text, "ProviderAddress" text, "ProviderType" text, "PayeeName"
+            text, "ProviderPhoneNumber" text, "ProviderMailingAddress" text, "WorkPhone" text, "EffectiveDate" timestamp, "Image" bytea,
+            "AgencyRepImage" text, "RegularHours" numeric, "VacationHours" numeric, "ProviderMailingAddress1" text, "ProviderCityStateZip"
+            text);
+    END IF;
+END $$;
+
+-- J209, a certificate: each schedule with its first regular and vacation lines and their weekdays (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_Default_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdCertificateLayout6"
+LANGUAGE sql STABLE AS $$
+    SELECT v."Variable", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 7), EXISTS
+           (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 7), r."Variable", r."RateType",
+           (b.n)."RegWeeklyHours", r."FullTimeRate", r."PartTimeRate", r."ScheduleDetailID", v."RateType", (b.n)."VacWeeklyHours", v."FullTimeRate",
+           v."PartTimeRate", v."ScheduleDetailID", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND
+           z."DayID" = 1), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 2), EXISTS
+           (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 3), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = true AND z."DayID" = 6), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 1), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 2), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 3), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 6), (b.a)."AgencyName", (b.a)."Phone", concat_ws(', ',
+           (b.a)."Address1", (b.a)."City", (b.a)."State" || ' ' || (b.a)."ZipCode"), (b.n)."SpecialistName", (b.sp)."Extension", (b.n)."ScheduleID", (b.n)."ChildName",
+           (b.n)."ChildID", (b.n)."BirthDate", (b.n)."ProgramCode", (b.fe)."FeeAmount", (b.fe)."FeeDate", (b.n)."Memo", (b.s)."SiblingDiscount", (b.n)."FamilyID",
+           (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."StartDate", (b.n)."StopDate", (b.f)."PrimaryHomePhone", (b.n)."ProviderID",
+           (b.n)."ProviderName", concat_ws(' ', (b.p)."Address1", (b.p)."Address2"), (b.n)."ProviderType", coalesce((b.p)."PayeeName", (b.p)."ProviderName"),
+           (b.p)."Phone", concat_ws(' ', coalesce((b.p)."MailAddress1", (b.p)."Address1"), coalesce((b.p)."MailCity", (b.p)."City") || ', ' ||
+           coalesce((b.p)."MailState", (b.p)."State") || ' ' || coalesce((b.p)."MailZipCode", (b.p)."ZipCode")), (b.f)."PrimaryWorkPhone", (b.n)."EffectiveDate",
+           (b.n)."Image", (b.ci)."Image", r."Hours", v."Hours", coalesce((b.p)."MailAddress1", (b.p)."Address1"), (b.p)."City" || ', ' || (b.p)."State" || ' ' ||
+           (b.p)."ZipCode"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, the family certificate of the same layout: the same rows.
+CREATE OR REPLACE FUNCTION "srptCertificate_Family_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
+RETURNS SETOF "rptdCertificateLayout6" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptCertificate_Default_obvoToRenroRio"("criCertificateID") $$;
+
+-- J209, the child care service agreement: each schedule's first line, its weekdays, meals and fees (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptChildCareServiceAgreement"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyName" text, "ProviderName" text, "ProviderAddress" text, "ProviderPhone" text, "ParentName" text, "FamilyID" integer,
+               "ParentAddress" text, "ParentCity" text, "ParentState" text, "ParentZipCode" text, "ChildName" text, "ChildID" integer,
+               "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "PrivateFamily" boolean, "Sunday" boolean, "Monday"
+               boolean, "Tuesday" boolean, "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean, "StartTime"
+               timestamp, "StopTime" timestamp, "Hours" numeric, "WeeklyHours" numeric, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "ProgramCode" text, "Breakfast" boolean, "Lunch" boolean, "Snack" boolean, "Dinner" boolean, "FullFeeRate" numeric,
+               "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."AgencyName", (b.n)."ProviderName", concat_ws(' ', (b.p)."Address1", (b.p)."Address2"), (b.p)."Phone", (b.n)."FamilyName", (b.n)."FamilyID",
+           concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.f)."City", (b.f)."State", (b.f)."ZipCode", (b.n)."ChildName", (b.n)."ChildID", (b.n)."StartDate",
+           (b.n)."StopDate", (b.n)."ScheduleID", (b.s)."PayFamily", EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" =
+           false AND z."DayID" = 1), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" =
+           2), EXISTS (SELECT 1 FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 3), EXISTS (SELECT 1
+           FROM "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 4), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 5), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 6), EXISTS (SELECT 1 FROM
+           "rptdScheduleDays"((b.n)."ScheduleID") z WHERE z."Vacation" = false AND z."DayID" = 7), (b.d1)."StartTime", (b.d1)."StopTime", (b.d1)."Hours",
+           (b.d1)."WeeklyHours", b."FTFee", b."PTFee", (b.n)."ProgramCode", (b.d1)."Breakfast", (b.d1)."Lunch", (b.d1)."Snack", (b.d1)."Dinner",
+           (b.d1)."FullFeeRate", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
+$$;
+
+-- J209, a certificate a row a regular day (time in and out, hours) with the certificate text (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("AgencyCSZ" text, "Phone" text, "ProviderName" text, "ProviderMailCSZ" text, "ProviderID" integer, "PayeeName" text,
+               "ProviderPhone" text, "ProviderMainCSZ" text, "ProviderType" text, "FamilyID" integer, "ChildID" integer, "BirthDate"
+               timestamp, "StartDate" timestamp, "StopDate" timestamp, "PayEnrolled" boolean, "PayActual" boolean, "WeekDay" text,
+               "Variable" boolean, "TimeInOut" text, "Hours" numeric, "Memo" text, "CertificateText" text, "PaymentType" text,
+               "ChildLastName" text, "ChildFirstName" text, "CertificateID" integer, "PrimaryFirstName" text, "PrimaryLastName" text,
+               "SecondaryFirstName" text, "SecondaryLastName" text, "SpecialistFirstName" text, "SpecialistLastName" text, "Address1" text,
+               "Address2" text, "ProviderAddress1" text, "ProviderAddress2" text, "MailAddress1" text, "MailAddress2" text, "FamilyAddress1"
+               text, "FamilyAddress2" text, "VariableHours" numeric, "ContractedHours" numeric, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.a)."Phone", (b.n)."ProviderName", coalesce((b.p)."MailCity", (b.p)."City") || ', ' ||
+           coalesce((b.p)."MailState", (b.p)."State") || ' ' || coalesce((b.p)."MailZipCode", (b.p)."ZipCode"), (b.n)."ProviderID", coalesce((b.p)."PayeeName",
+           (b.p)."ProviderName"), (b.p)."Phone", (b.p)."City" || ', ' || (b.p)."State" || ' ' || (b.p)."ZipCode", (b.n)."ProviderType", (b.n)."FamilyID", (b.n)."ChildID",
+           (b.n)."BirthDate", (b.n)."StartDate", (b.n)."StopDate", (b.s)."PayEnrolled", (b.s)."PayActual", r."WeekDay", (b.d1)."Variable", to_char(r."StartTime",
+           'HH12:MI AM') || ' - ' || to_char(r."StopTime", 'HH12:MI AM'), (b.d1)."Hours", (b.n)."Memo", (SELECT x."CertificateText" FROM
+           "srptCertificate_Text"(false) x LIMIT 1), (SELECT x."PaymentType" FROM "tlkpPaymentType" x WHERE x."PaymentTypeID" =
+           (b.d1)."PaymentTypeID"), (b.n)."ChildLastName", (b.n)."ChildFirstName", (b.n)."CertificateID", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
+           (b.f)."SecondaryFirstName", (b.f)."SecondaryLastName", (b.sp)."FirstName", (b.sp)."LastName", (b.a)."Address1", (b.a)."Address2", (b.n)."ProviderAddress1",
+           (b.n)."ProviderAddress2", (b.a)."Address1", (b.a)."Address2", (b.f)."Address1", (b.f)."Address2", CASE WHEN (b.d1)."Variable" THEN (b.d1)."WeeklyHours" END,
+           (b.n)."RegWeeklyHours", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- J209, a certificate a row a day (regular and vacation times) with the rates by rate type, the agency's and the market's (a) (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_WellaTec"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("CertificateID" integer, "StartDate" timestamp, "StopDate" timestamp, "AgencyName" text, "DayOfWeek" text, "VacTime" text,
+               "RegTime" text, "ProviderID" integer, "LicenseNo" text, "ProviderAPID" text, "ProviderPayeeName" text, "SpecialistName" text,
+               "SpecialistEmail" text, "ScheduleID" integer, "ChildName" text, "BirthDate" timestamp, "ParentName" text, "SchoolName" text,
+               "SchoolTrackName" text, "TotalHours" numeric, "OtherRates" text, "FullTimeFee" numeric, "PartTimeFee" numeric,
+               "RateDescription" text, "AgeGroup" text, "EffectiveDate" timestamp, "rHrFullTime" numeric, "aHrFullTime" numeric,
+               "rHrPartTime" numeric, "aHrPartTime" numeric, "rDailyFullTime" numeric, "aDailyFullTime" numeric, "rDailyPartTime" numeric,
+               "aDailyPartTime" numeric, "rWeeklyFullTime" numeric, "aWeeklyFullTime" numeric, "rWeeklyPartTime" numeric, "aWeeklyPartTime"
+               numeric, "rMonthlyFullTime" numeric, "aMonthlyFullTime" numeric, "rMonthlyPartTime" numeric, "aMonthlyPartTime" numeric,
+               "Memo" text, "ProviderPhone" text, "ParentPhone" text, "SpecialistPhone" text, "ProviderAddress1" text, "ProviderAddress2"
+               text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "Variable" boolean, "ProviderTypeCode" text, "Image"
+               bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT (b.n)."CertificateID", (b.n)."StartDate", (b.n)."StopDate", (b.a)."AgencyName", r."WeekDay", to_char(v."StartTime", 'HH12:MI AM') || ' - ' ||
+           to_char(v."StopTime", 'HH12:MI AM'), to_char(r."StartTime", 'HH12:MI AM') || ' - ' || to_char(r."StopTime", 'HH12:MI AM'),
+           (b.n)."ProviderID", (b.p)."LicenseNoPreSchool", (b.p)."ProviderAPID", coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."SpecialistName",
+           (b.sp)."Email", (b.n)."ScheduleID", (b.n)."ChildName", (b.n)."BirthDate", (b.n)."FamilyName", (SELECT y."SchoolName" FROM "tlnkChildSchool" x JOIN
+           "tblSchool" y ON y."SchoolID" = x."SchoolID" WHERE x."ChildID" = (b.n)."ChildID" ORDER BY x."StartDate" DESC NULLS LAST LIMIT 1),
+           (SELECT y."SchoolTrack" FROM "tlnkChildSchool" x JOIN "tlkpSchoolTrack" y ON y."SchoolTrackID" = x."SchoolTrackID" WHERE
+           x."ChildID" = (b.n)."ChildID" ORDER BY x."StartDate" DESC NULLS LAST LIMIT 1), (b.n)."RegWeeklyHours", (SELECT string_agg(o."RateType" ||
+           ' ' || o."CareTime" || ' ' || o."Rate", ', ') FROM "srptProviderNOA_subOtherRates"((b.n)."CertificateID") o), b."FTFee",
+           b."PTFee", (SELECT x."RateType" FROM "tlkpRateType" x WHERE x."RateTypeID" = (b.d1)."RateTypeID"), (SELECT ab."AgeBracket" FROM
+           "tlkpAgeBracket" ab WHERE ab."MinAge" <= "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate") AND ab."MaxAge" > "ppAge"((b.n)."BirthDate",
+           (b.n)."EffectiveDate") ORDER BY ab."MinAge" DESC LIMIT 1), (b.n)."EffectiveDate", CASE WHEN (b.d1)."RateTypeID" = 1 THEN (b.d1)."FullTimeRate"
+           END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 1, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 1 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 1, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN
+           (b.d1)."RateTypeID" = 2 THEN (b.d1)."FullTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 2 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 2,
+           "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 2 THEN (b.d1)."PartTimeRate" END, CASE
+           WHEN (b.d1)."RateTypeID" = 2 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 2, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN (b.d1)."FullTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 3, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN
+           (b.d1)."RateTypeID" = 3 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 3 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 3,
+           "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN (b.d1)."FullTimeRate" END, CASE
+           WHEN (b.d1)."RateTypeID" = 4 THEN "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 1, 4, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"),
+           (b.n)."EffectiveDate") END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN (b.d1)."PartTimeRate" END, CASE WHEN (b.d1)."RateTypeID" = 4 THEN
+           "ppRMR"((b.d1)."ProgramID", (b.n)."ProviderID", 2, 4, "ppAge"((b.n)."BirthDate", (b.n)."EffectiveDate"), (b.n)."EffectiveDate") END, (b.n)."Memo",
+           (b.p)."Phone", (b.f)."PrimaryHomePhone", (b.n)."SpecialistPhone", (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity",
+           (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.d1)."Variable", (b.ty)."ProviderTypeCode", (b.n)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+$$;
+
+-- J209, a certificate: each schedule's first line, its hours a weekday, rate and provider kind (the certificate's schedules, rptdNOA).
+CREATE OR REPLACE FUNCTION "srptCertificate_ZenvoTra"("criCertificateID" double precision DEFAULT 0)
+RETURNS TABLE ("ProgramCostCenter" text, "CareTime" text, "RateType" text, "SunHrs" numeric, "SatHrs" numeric, "FriHrs" numeric, "ThursHrs"
+               numeric, "WedHrs" numeric, "TuesHrs" numeric, "MonHrs" numeric, "Amount" numeric, "nonschool" boolean, "StartDate" timestamp,
+               "ProviderID" integer, "ProviderPayeeName" text, "ParentName" text, "Exempt" boolean, "SchoolDistrictsSite" boolean,
+               "ChildCareCenter" boolean, "FamilyChildCareHome" boolean, "ContactName" text, "ParentAddress" text, "FamilyID" integer,
+               "AgencyName" text, "AgencyRepImageDate" timestamp, "ScheduleID" integer, "ChildAgeExtended" text, "ChildID" integer,
+               "ChildName" text, "BirthDate" timestamp, "ProgramCode" text, "ProviderAPID" text, "MailAddress1" text, "MailAgencyCSZ" text,
+               "SpecialistName" text, "ProviderPhone" text, "ParentHomePhone" text, "ParentWorkPhoneExtension" text, "ParentWorkPhone" text,
+               "SpecialistPhone" text, "AgencyPhone" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
+               "ProviderState" text, "ProviderZipCode" text, "CoPay" boolean, "Memo" text, "Image" bytea, "AgencyRepImage" text)
+LANGUAGE sql STABLE AS $$
+    SELECT (SELECT g."CostCenter" FROM "tblProgram" g WHERE g."ProgramID" = (b.d1)."ProgramID"), (SELECT x."CareTime" FROM "tlkpCareTime" x
+           WHERE x."CareTimeID" = 1), (SELECT x."RateType" FROM "tlkpRateType" x WHERE x."RateTypeID" = (b.d1)."RateTypeID"),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 1), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 7),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 6), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 5),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 4), "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 3),
+           "rptdDayHours"((b.d1)."ScheduleDetailID", (b.d1)."Hours", 2), (b.d1)."FullTimeRate", true, (b.n)."StartDate", (b.n)."ProviderID",
+           coalesce((b.p)."PayeeName", (b.p)."ProviderName"), (b.n)."FamilyName", coalesce((b.ty)."ProviderTypeExempt", false), coalesce((b.ty)."ProviderType"
+           ILIKE '%school%', false), coalesce((b.ty)."ProviderType" ILIKE '%center%', false), coalesce((b.ty)."ProviderType" ILIKE '%home%', false),
+           (b.n)."FamilyName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.a)."AgencyName", (b.ci)."EntryDate", (b.n)."ScheduleID",
+           date_part('year', age((b.n)."EffectiveDate", (b.n)."BirthDate"))::int || ' years ' || date_part('month', age((b.n)."EffectiveDate",
+           (b.n)."BirthDate"))::int || ' months', (b.n)."ChildID", (b.n)."ChildName", (b.n)."BirthDate", (b.n)."ProgramCode", (b.p)."ProviderAPID", (b.a)."Address1",
+           (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.n)."SpecialistName", (b.p)."Phone", (b.f)."PrimaryHomePhone", NULL::text,
+           (b.f)."PrimaryWorkPhone", (b.n)."SpecialistPhone", (b.a)."Phone", (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity",
+           (b.n)."ProviderState", (b.n)."ProviderZipCode", coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR coalesce((b.d1)."PartTimeCoPay", 0) <> 0, (b.n)."Memo",
+           (b.n)."Image", (b.ci)."Image"
+    FROM "rptdCertificateBase"("criCertificateID") b
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
+    LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
+    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
 $$;

@@ -75,7 +75,6 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
             listOfObjectNames.Add("ComplianceTaskBatchForm")
             listOfObjectNames.Add("ClearPPQLockForm")
             listOfObjectNames.Add("ProgramTransferForm")
-            listOfObjectNames.Add("ProgramTransferForm")
             listOfObjectNames.Add("SMSUtilityForm")
             listOfObjectNames.Add("Family9600QueueForm")
             listOfObjectNames.Add("8501LockQueueForm")
@@ -124,7 +123,8 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
         <HttpGet>
         Function Groups() As ActionResult
-            Return Json(GroupRepository.List(), "text/json", JsonRequestBehavior.AllowGet)
+            ' The groups' own fields: their users and rights lead back to the group, which the serializer refuses.
+            Return Json(GroupRepository.List().Select(Function(g) New With {g.ID, g.Name, g.DisplayLicenseExpirationNotice}), "text/json", JsonRequestBehavior.AllowGet)
         End Function
 
         ''' <summary>
