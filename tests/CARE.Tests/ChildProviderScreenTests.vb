@@ -87,6 +87,29 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>J053, J054: a teacher is added to the provider's classroom, and its Monday copied to the week's other weekdays.</summary>
+    <Fact>
+    Public Sub TeacherIsAddedToAClassroomAndItsDayCopiedToTheWeek()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim teacher = "Teacher" & TestData.UniqueText()
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Classroom/Create", "ProviderID", providerID.ToString(), "Name", "Room", "MaximumEnrollment", "10")
+        Dim classroomID, teacherID As Integer
+        Using db As New CAREEntities
+            classroomID = db.Classrooms.Single(Function(c) c.ProviderID = providerID).ID
+        End Using
+        Site.Post("/CaseManagement/Classroom/" & classroomID & "/Teachers/Create", "ClassroomID", classroomID.ToString(), "LastName", teacher,
+                  "FirstName", "Tina", "StartDate", "01/01/2027", "PrimaryTeacher", "true")
+        Assert.Contains(teacher, Site.GetPage("/CaseManagement/Classroom/" & classroomID & "/Teachers/List"))
+        Using db As New CAREEntities
+            teacherID = db.ClassroomTeachers.Single(Function(t) t.ClassroomID = classroomID).ID
+        End Using
+        Dim schedule = "/CaseManagement/ProviderClassroomTeacherSchedule/"
+        Site.Post(schedule & "Create?parentId=" & teacherID, "TeacherID", teacherID.ToString(), "Day", "2", "StartTime", "01/01/1900 08:00",
+                  "StopTime", "01/01/1900 14:00", "Hours", "6")
+        Site.GetPage(schedule & "CopyDay?TeacherID=" & teacherID & "&StartTime=01/01/1900%2008:00&StopTime=01/01/1900%2014:00&Day=2&Hours=6")
+        Assert.Contains("""weeklyHours"":30", Site.GetPage(schedule & "updateHours?parentId=" & teacherID))
+    End Sub
+
     ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
