@@ -58,14 +58,8 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub FamilyFeeIsCalculatedFromTheIncomeBracket()
         Dim id = AddFamily("Fee" & TestData.UniqueText())
-        Dim incomeFeeID = CInt(Sql("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Test schedule') RETURNING ""FamilyFeeDescriptionID""),
-                f AS (INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"")
-                      SELECT '2020-01-01', 3, v.i, v.ft, v.pt, 0, v.r, d.""FamilyFeeDescriptionID"" FROM d, (VALUES (2000, 5, 3, 1), (3000, 10, 6, 2)) v(i, ft, pt, r)),
-                u AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT ""FamilyFeeDescriptionID"" FROM d) WHERE ""FamilyID"" = " & id & ")
-            INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"")
-            VALUES (" & id & ", 0, '2024-01-01', '2024-02-01', 3, 0, false, false, true) RETURNING ""IncomeFeeID"""))
-        Sql("WITH s AS (INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID"")
-            INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") SELECT " & incomeFeeID & ", s.""IncomeSourceID"", a FROM s, unnest(ARRAY[1500, 1000]) a")
+        AddFeeSchedule(id)
+        Dim incomeFeeID = AddIncomeRecord(id, "2024-01-01", 1500, 1000)
 
         Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/CalculateFamilyFees"
         Dim fee = Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString())
@@ -74,6 +68,48 @@ Public Class FamilyScreenTests
 
         Sql("UPDATE ""tlnkFamilyIncome"" SET ""IncomeAmount"" = 2000 WHERE ""IncomeFeeID"" = " & incomeFeeID & " AND ""IncomeAmount"" = 1500")
         Assert.Contains("""FTFee"":10.0000,""PTFee"":6.0000,""Rank"":2", Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString()))
+    End Sub
+
+    ''' <summary>Gives a family its own fee schedule for size 3: income 2000 brings fees 5/3 (rank 1, 40th percentile),
+    ''' 3000 fees 10/6 (rank 2, 85th).</summary>
+    Private Shared Sub AddFeeSchedule(id As Integer)
+        Sql("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Test schedule') RETURNING ""FamilyFeeDescriptionID""),
+                f AS (INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"")
+                      SELECT '2020-01-01', 3, v.i, v.ft, v.pt, v.p, v.r, d.""FamilyFeeDescriptionID"" FROM d, (VALUES (2000, 5, 3, 40, 1), (3000, 10, 6, 85, 2)) v(i, ft, pt, p, r))
+            UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT ""FamilyFeeDescriptionID"" FROM d) WHERE ""FamilyID"" = " & id)
+    End Sub
+
+    ''' <summary>An income record of size 3 in effect from the date, with income lines of the amounts; its ID.</summary>
+    Private Shared Function AddIncomeRecord(id As Integer, effectiveDate As String, ParamArray amounts As Integer()) As Integer
+        Return CInt(Sql("WITH h AS (INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"")
+                VALUES (" & id & ", 0, '" & effectiveDate & "', '" & effectiveDate & "', 3, 0, false, false, true) RETURNING ""IncomeFeeID""),
+                s AS (INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID""),
+                i AS (INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") SELECT h.""IncomeFeeID"", s.""IncomeSourceID"", a FROM h, s, unnest(ARRAY[" & String.Join(",", amounts) & "]) a)
+            SELECT ""IncomeFeeID"" FROM h"))
+    End Function
+
+    ''' <summary>An income change notice generated with no template chosen takes its category's template, with the family's
+    ''' current and prior income, fee and size in place of its codes; an income that reaches the bracket of the
+    ''' MaxStateMedianFamilyIncomePercentage option's percentile is reported as over it, one below as not.</summary>
+    <Fact>
+    Public Sub IncomeChangeNoticeIsGeneratedWithItsIncomeCodes()
+        Dim id = AddFamily("Gen" & TestData.UniqueText())
+        AddFeeSchedule(id)
+        Dim prior = AddIncomeRecord(id, "2024-01-01", 2500), current = AddIncomeRecord(id, "2025-01-01", 3200)
+        Dim code = TestData.UniqueText()
+        Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('MaxStateMedianFamilyIncomePercentage', 'FamilyIncomeExceedsMaxPercentNotification');
+             INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('MaxStateMedianFamilyIncomePercentage', '85'), ('FamilyIncomeExceedsMaxPercentNotification', '1');
+             WITH c AS (INSERT INTO ""tlkpNOACategory"" (""NOACategory"", ""NOACategoryCode"") VALUES ('Income change', '" & code & "') RETURNING ""NOACategoryID"")
+             INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
+             SELECT 0, ""NOACategoryID"", 'Income', 'From @@PrevIncome to @@CurIncome, fee @@PrevFeesFT to @@CurFeesFT, size @@CurSize.', false, false, false, false, false, false, false, false, false, false, false, false, false, false FROM c")
+        Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/"
+        Assert.Contains("""IncomeExcess"":true,""IncomeExceedsMaxPercent"":85", Site.GetPage(path & "CheckIncomeExceedsMaxPercent?familyIncomeFeeHistoryID=" & current))
+        Assert.Contains("""IncomeExcess"":false", Site.GetPage(path & "CheckIncomeExceedsMaxPercent?familyIncomeFeeHistoryID=" & prior))
+
+        Dim query = "?familyID=" & id & "&EffectiveDate=01/15/2026&NOACategoryCode=" & code & "&NewIncomeRecord=false"
+        Assert.Contains("value=""" & code & """", Site.GetPage(path & "NOATemplateSelection" & query & "&GenerateNOAOption=1"))
+        Dim notice = CInt(Regex.Match(Site.GetPage(path & "GenerateNOA" & query & "&TemplateID=0"), """NOAID"":(\d+)").Groups(1).Value)
+        Assert.Equal("From $2,500.00 to $3,200.00, fee $5.00 to $10.00, size 3. True", Sql("SELECT ""NOAText"" || ' ' || initcap(""Change""::text) FROM ""tlnkFamilyNOA"" WHERE ""FamilyNOAID"" = " & notice & " AND ""FamilyID"" = " & id))
     End Sub
 
     ''' <summary>Runs SQL on the test database (CARE_PGPORT); the first value it returns.</summary>
@@ -117,8 +153,8 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain(marker, Site.GetPage("/CaseManagement/Family/" & tab & "/" & id))
     End Sub
 
-    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, and its
-    ''' reason-for-action form (ZENROVEX approval) shown and saved.</summary>
+    ''' <summary>A notice of action: created from its Add form, listed on the family's NOA tab, copied, its
+    ''' reason-for-action form (ZENROVEX approval) shown and saved, and the copy deleted (an audit log row).</summary>
     <Fact>
     Public Sub NoticeIsCreatedCopiedAndItsActionFormSaved()
         Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
@@ -141,6 +177,116 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
                   "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
         Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
+        Site.Post("/CaseManagement/FamilyNOA/Delete?familyID=" & id & "&ID=" & copyID)
+        Assert.Equal(1, Regex.Matches(Site.GetPage("/CaseManagement/Family/NOA/" & id), Regex.Escape(text)).Count)
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
+    End Sub
+
+    ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required and ST1-10A documents; its
+    ''' request for documentation leaves a reminder and a case note naming them; a VALSATRO ST112 form keeps each child's
+    ''' days and hours of care; the hours text copies the child's schedule memo; templates of its type and action are offered.</summary>
+    <Fact>
+    Public Sub NoticeKeepsItsChildrenSchedulesDocumentsAndCareHours()
+        Dim data As New AttendanceFeeData(), text = "Template " & TestData.UniqueText(), document = "Doc " & TestData.UniqueText()
+        Dim id = data.FamilyID.ToString(), noaPath = "/CaseManagement/FamilyNOA/"
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING;
+             UPDATE ""tblSchedule"" SET ""Memo"" = 'Mon-Fri 8-1' WHERE ""ScheduleID"" = " & data.ScheduleID & ";
+             DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'CopyScheduleMemoTextToHoursTextForNewFamilyNOA';
+             INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '1');
+             INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
+             VALUES (5, 0, 'Approval', '" & text & "', false, false, true, false, false, false, false, false, false, false, false, false, false, false)")
+        Site.Post(noaPath & "Create", "FamilyID", id, "NOADate", "03/01/2025", "EffectiveDate", "03/15/2025", "AppealDate", "03/20/2025", "NOAText", "Kids", "FamilyNOATypeID", "5")
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id).ToString(), keys = "?parentID=" & id & "&id=" & noa
+        Dim row = Regex.Match(Site.GetPage(noaPath & "ChildrenSelector" & keys), "name=""FamilyNOAChildproviderid"" value=""(\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateChildrenListing", "FamilyNOAID", noa, "FamilyNOAChildproviderid", row, "providerID", data.ProviderID.ToString(), "includeOnNOA", "True")
+        row = Regex.Match(Site.GetPage(noaPath & "ScheduleSelector" & keys & "&effectiveDate=03/15/2025&NOATypeID=5"), "name=""FamilyNOAChildScheduleid"" value=""(\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateScheduleListing", "FamilyNOAID", noa, "FamilyNOAChildScheduleid", row, "includeOnNOA", "True", "IncludeClosedSched", "False")
+        Assert.Equal(data.ChildID & " " & data.ProviderID & " " & data.ScheduleID, Sql("SELECT concat_ws(' ', p.""ChildID"", p.""ProviderID"", s.""ScheduleID"") FROM ""tlnkFamilyNOAChildProvider"" p JOIN ""tlnkFamilyNOAChildSchedule"" s USING (""FamilyNOAID"") WHERE ""FamilyNOAID"" = " & noa))
+
+        Dim doc = Sql("INSERT INTO ""tlkpRequiredDocument"" (""RequiredDocumentCode"", ""RequiredDocument"", ""Inactive"") VALUES ('RD', '" & document & "', false) RETURNING ""RequiredDocumentID""").ToString()
+        Assert.Contains(document, Site.GetPage(noaPath & "RequiredDocumentSelector" & keys & "&languageID=2"))
+        Site.Post(noaPath & "UpdateDocuments" & keys, "LanguageID", "2", "assigned_documents", doc)
+        For Each kind In {"1", "2"}
+            Site.GetPage(noaPath & "GenerateReminder_CaseNotesAtRequestForDoc?NOAID=" & noa & "&GenerationTypeID=" & kind)
+        Next
+        Assert.Equal("2025-03-15 Request for documentation: " & document, Sql("SELECT ""DueDate""::date || ' ' || ""Description"" FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+        Assert.Contains(document & ", due 03/15/2025", Site.GetPage("/CaseManagement/Family/CaseNotes/" & id))
+        Dim other = Sql("INSERT INTO ""tlkpParticipantOtherDocuments_ST110A"" (""ParticipantOtherDocumentsCode"", ""ParticipantOtherDocuments"") VALUES ('PO', '" & document & "') RETURNING ""ParticipantOtherDocumentsID""").ToString()
+        Dim viewURL = Regex.Match(Site.GetPage(noaPath & "ParticipantDocumentSelector" & keys), "name=""ViewURL"" value=""([^""]+)""").Groups(1).Value
+        Site.Post(noaPath & "Update_DALLAFEN_TALREVAN_ST110A_Documents" & keys & "&docType=1", "ViewURL", viewURL, "assigned_documents", other)
+        Assert.Contains("value=""" & other & """ checked=""checked"" /> " & document, Site.GetPage(noaPath & "ParticipantDocumentSelector" & keys))
+
+        Dim form = Site.GetPage(noaPath & "DisplayActionForm?selectedNOATypeID=2&selectedAction=InitialApproval&DALLAFENFormatID=11&ZENROVEXFormatID=0&parentID=" & id & "&familyNOAID=" & noa & "&EffectiveDate=03/15/2025")
+        Dim line = Regex.Match(form, "name=""(DaysOfCare_\d+)""").Groups(1).Value
+        Site.Post(noaPath & "UpdateAction/" & noa & "?NOATypeID=2&parentId=" & id, "ViewURL", "~/Areas/CaseManagement/Views/FamilyNOA/DALLAFEN/VALSATRO/ST112.ascx", "selectedAction", "InitialApproval",
+                  "DALLAFENFormatID", "11", "ZENROVEXFormatID", "0", line, "Mon-Fri", line.Replace("Days", "Hours"), "25")
+        Assert.Equal("Mon-Fri 25", Sql("SELECT ""DaysOfCare"" || ' ' || ""HoursOfCare"" FROM ""tlnkFamilyNOA_VALSATRO_ST112_Child"" WHERE ""FamilyNOAID"" = " & noa))
+
+        Assert.Contains("""MemoText"":""Mon-Fri 8-1""", Site.GetPage(noaPath & "CopyScheduleMemoTextToHoursText?FamilyID=" & id & "&EffectiveDate=03/15/2025"))
+        Dim flags = String.Concat({"Determination", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "Spanish"}.Select(Function(f) "&" & f & "=false"))
+        Assert.Contains(text, Site.GetPage(noaPath & "RequeryNOATemplates?FamilyID=" & id & "&NOATypeID=5&EffectiveDate=03/15/2025&InitialApproval=true" & flags))
+        Assert.DoesNotContain(text, Site.GetPage(noaPath & "RequeryNOATemplates?FamilyID=" & id & "&NOATypeID=5&EffectiveDate=03/15/2025&InitialApproval=false" & flags.Replace("Denied=false", "Denied=true")))
+    End Sub
+
+    ''' <summary>A child's emergency contact that is its family's primary parent (row -2): the phones saved on it are the
+    ''' parent's on the family record.</summary>
+    <Fact>
+    Public Sub ParentEmergencyContactPhonesAreSavedOnTheFamily()
+        Dim data As New AttendanceFeeData()
+        Sql("INSERT INTO ""tlkpRelationship"" (""Relationship"", ""RelationshipCode"") SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM ""tlkpRelationship"");
+             UPDATE ""tblFamily"" SET ""PrimaryRelationshipID"" = (SELECT min(""RelationshipID"") FROM ""tlkpRelationship"") WHERE ""FamilyID"" = " & data.FamilyID)
+        Site.Post("/CaseManagement/ChildEmergencyContact/Update/-2?parentId=" & data.ChildID, "HomePhoneNumber", "(555) 111-2222", "CellPhoneNumber", "5553334444", "PhoneNumber", "5556667777", "Extension", "12")
+        Assert.Equal("5551112222 5553334444 5556667777 12", Sql("SELECT concat_ws(' ', ""PrimaryHomePhone"", ""PrimaryCellPhone"", ""PrimaryWorkPhone"", ""PrimaryWorkPhoneExtension"") FROM ""tblFamily"" WHERE ""FamilyID"" = " & data.FamilyID))
+    End Sub
+
+    ''' <summary>A child's schedule checked against its family's need (Schedule/ValidateByFamilyNeed, on the schedule's
+    ''' working copy): care on a day no need schedule covers, and care starting before the need hours, are reported.</summary>
+    <Fact>
+    Public Sub ScheduleOutsideTheFamilysNeedIsReported()
+        Dim data As New AttendanceFeeData()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING")
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Working', 'W', false) RETURNING ""NeedStatusID""").ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & data.FamilyID, "FamilyID", data.FamilyID.ToString(), "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1",
+                  "ServiceStartDate", "01/01/2025", "Name", "Work", "HasSchedule", "1", "EffectiveDate", "01/01/2025", "WeeklyHoursTotal", "32", "RowCount", "1", "Hours1", "8",
+                  "StartTime1", "09:00", "StopTime1", "17:00", "Monday1", "true", "Tuesday1", "true", "Wednesday1", "true", "Thursday1", "true")
+        Site.GetPage("/CaseManagement/Schedule/Enrollment/" & data.ScheduleID & "/0")
+        Dim result = Site.GetPage("/CaseManagement/Schedule/ValidateByFamilyNeed?ScheduleId=" & data.ScheduleID)
+        Assert.Contains("""isValid"":0", result)
+        Assert.Contains("Care on Monday from 08:00 to 13:00 is outside the family\u0027s need hours (09:00 to 17:00).", result)
+        Assert.Contains("Care on Friday falls on no day of the family\u0027s need schedules.", result)
+    End Sub
+
+    ''' <summary>The case file's print tabs post the family's ID to their reports; the employer lookup finds an employer.</summary>
+    <Fact>
+    Public Sub CaseFilePrintTabsAndEmployerLookupServeTheFamily()
+        Dim id = AddFamily("Print" & TestData.UniqueText())
+        For Each printTab In {"NineDataElements|NineDataElementsReport/DisplayReport", "FoodProgramApplication|FoodProgramApplicationReport/DisplayReport",
+                         "PersonalRights|PersonalRightsReport/DisplayReport", "Enrollment|NonSubsidizedEnrollmentReport/DisplayReport", "MELRATIA9600|MELRATIA9600Report/DisplayReport",
+                         "EssentialWorkerApplication|MELRATIA9600Report/DisplayReport_EssentialWorker", "MELRATIA9600Queue|MELRATIA9600Report/DisplayReport"}
+            Dim parts = printTab.Split("|"c), page = Site.GetPage("/CaseManagement/Family/" & parts(0) & "/" & id)
+            Assert.Contains("action=""/Reports/" & parts(1) & """", page)
+            Assert.Contains("name=""FamilyID"" type=""hidden"" value=""" & id & """", page)
+        Next
+        Dim employer = "Employer" & TestData.UniqueText()
+        Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('" & employer & "')")
+        Assert.Contains("<td>" & employer & "</td>", Site.GetPage("/CaseManagement/Family/SearchEmployer?EmployerName=" & employer))
+    End Sub
+
+    ''' <summary>A service need copied from its copy form: the old need stops on the date given, the new one starts with its
+    ''' week schedule line.</summary>
+    <Fact>
+    Public Sub ServiceNeedIsCopiedWithItsNewSchedule()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING")
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
+        Dim id = AddFamily("Copy" & TestData.UniqueText()).ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Old job")
+        Dim old = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Contains("name=""FamilyNeedID"" type=""hidden"" value=""" & old & """", Site.GetPage("/CaseManagement/FamilyServiceNeed/CopyNeed/" & old & "?parentId=" & id))
+        Site.Post("/CaseManagement/FamilyServiceNeed/CopySchedule", "FamilyID", id, "FamilyNeedID", old, "Employment", "1", "OldStopDate", "06/30/2026", "FamilyNeedStatusID", need,
+                  "FamilyMemberID", "1", "ServiceStartDate", "07/01/2026", "Name", "New job", "EffectiveDate", "07/01/2026", "WeeklyHoursTotalCopy", "20", "Memo", "copied",
+                  "RowCnt", "1", "Hours_1", "4", "StartTime_1", "09:00", "StopTime_1", "13:00", "Monday_1", "true")
+        Assert.Equal("Old job 2026-06-30|New job 20.0000 4.0000 t", Sql("SELECT string_agg(concat_ws(' ', n.""Name"", n.""StopDate""::date, s.""WeeklyHours"", d.""Hours"", d.""Monday""), '|' ORDER BY n.""FamilyServiceNeedID"")
+            FROM ""tblFamilyServiceNeed"" n LEFT JOIN ""tblFamilyServiceNeedSchedule"" s USING (""FamilyServiceNeedID"") LEFT JOIN ""tblFamilyServiceNeedScheduleDetail"" d USING (""FamilyServiceNeedScheduleID"") WHERE n.""FamilyID"" = " & id))
     End Sub
 
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
@@ -177,6 +323,9 @@ Public Class FamilyScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Family/PaymentPlan/" & id)
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
+        Dim plan = Sql("SELECT ""PaymentPlanID"" FROM ""tblFamilyPaymentPlan"" WHERE ""FamilyID"" = " & id).ToString()
+        Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyPaymentPlan/Delete/" & plan & "?parentId=" & id))
+        Assert.Equal(100D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND NOT ""Void""")))
     End Sub
 
     ''' <summary>Certification and eligibility dates: a certification that stops before it starts is refused, and so is
@@ -197,7 +346,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>
-    <Fact(Skip:="Passes alone; after the whole suite the family's reminder list does not show the new reminder (order dependence not yet traced).")>
+    <Fact>
     Public Sub ReminderIsAddedChangedAndDeleted()
         Dim id = AddFamily("Rem" & TestData.UniqueText())
         Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
@@ -368,6 +517,8 @@ Public Class FamilyScreenTests
         Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
         Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
         Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
+        Assert.Contains("name=""Tue2""", Site.GetPage(screen & "WeekDaysPopup?WeeklySchedule=20&Counter=2"))
+        Assert.Contains("name=\u0027Memo\u0027 value=\u0027term\u0027", Site.Post(screen & "CloneScheduleContent", "Memo", "term"))
         Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
                   "RowCount", "1", "Hours1", "4", "StartTime1", "09:00", "StopTime1", "13:00", "Tuesday1", "true")
         Dim scheduleID = Sql("SELECT ""FamilyServiceNeedScheduleID"" FROM ""tblFamilyServiceNeedSchedule"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
@@ -420,7 +571,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>A family document uploaded with its file (multipart, as the Add form sends it): listed with its category,
-    ''' its file served back, its description changed with the file kept, and deleted.</summary>
+    ''' its file served back, its description changed with the file kept, a new file uploaded in its place, and deleted.</summary>
     <Fact>
     Public Sub DocumentIsUploadedServedChangedAndDeleted()
         Dim id = AddFamily("Doc" & TestData.UniqueText())
@@ -437,6 +588,8 @@ Public Class FamilyScreenTests
         fields(3) = "April stub"
         Assert.Contains("<td>April stub</td>", PostFile("/CaseManagement/FamilyLaserficheDocument/Update?familyID=" & id & "&familyDocumentID=" & document, "FileUpload2", Nothing, fields))
         Assert.Equal(text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
+        PostFile("/CaseManagement/FamilyLaserficheDocument/Upload?familyID=" & id & "&familyDocumentID=" & document, "FileUpload1", "new " & text)
+        Assert.Equal("new " & text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
         Site.Post("/CaseManagement/FamilyLaserficheDocument/Delete?familyID=" & id & "&familyDocumentID=" & document)
         Assert.DoesNotContain("April stub", Site.GetPage("/CaseManagement/Family/Documents/" & id))
     End Sub
@@ -479,6 +632,9 @@ Public Class FamilyScreenTests
         Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
         Assert.Contains("from provider", Site.GetPage(search & "provider,"))
+        Dim message = "Please call " & TestData.UniqueText()
+        Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", message, "SendMessage", "true")
+        Assert.Equal(message, Sql("SELECT ""Message"" FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = " & id))
     End Sub
 
     ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>

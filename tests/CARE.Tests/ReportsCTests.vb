@@ -64,8 +64,8 @@ Public Class ReportsCTests
 
     <Fact>
     Public Sub J178_GroupRightsAndUsers()
-        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
-        AssertPdf(Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
+        AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
                   "User" & T & ", Una", "u" & T, "Inactive")
         Assert.DoesNotContain("u" & T, Post("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "1"))
     End Sub
@@ -99,7 +99,7 @@ Public Class ReportsCTests
     End Sub
     <Fact>
     Public Sub J161_NOATemplateListing()
-        AssertPdf(Post("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
+        AssertPdf(Report("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
     End Sub
 
     <Fact>
@@ -232,10 +232,12 @@ Public Class ReportsCTests
     End Sub
     <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
-        Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
+        Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
                   "ZipCode", "95000", "PhoneNumber", "5305551212")
         Assert.Contains("value=""Center " & T & """", Site.GetPage("/Reports/FoodProgramApplicationReport/ModifyHeader/" & division))
+        AssertPdf(Report("/Reports/FoodProgramApplicationReport/DisplayReport", "EffectiveDate", "03/01/2026", "DivisionID", division, "FamilyID", Fam.ToString()),
+                  "Center " & T, "5 Elm Town 95000", "Kid" & T, "Kim")
         ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
@@ -245,5 +247,159 @@ Public Class ReportsCTests
         ' March: February's 150 brought forward, then 150 (billed again) and 75.50: 375.50 due.
         AssertPdf(Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3",
                        "FamilyTerminationStatus", "1"), "Pat Fam" & T, "From 3/1/2026 To 3/31/2026", "Fee March " & T, "150.0000", "225.5000", "375.5000")
+    End Sub
+    <Fact>
+    Public Sub J160_FamilyNoticesOfAction()
+        Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        ' The approval in the default staff layout: the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
+        AssertPdf(Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()), "[X] Services Approved to Begin:", "Pat Fam" & T,
+                  "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
+        ' The letter (type 6) from its specialist.
+        AssertPdf(Post("/Reports/FamilyNOAReport/DisplayReport", "ID", (noa + 1).ToString()), "Dear Pat Fam" & T & ":", "Letter " & T, "Sam Spec" & T)
+    End Sub
+    ''' <summary>Saves a FENVARIO report's header and accounting over HTTP (division 1, program group 0, the fiscal year of March 2026).</summary>
+    Private Sub SaveHeaderAndAccounting(controller As String, ParamArray accounting As String())
+        Site.Post("/Reports/" & controller & "/SaveHeader/1", "ProgramGroupID", "0", "AgencyName", "Agency " & T, "County", "County " & T)
+        Assert.Contains("name=""FiscalYear"" value=""07/01/2025""", Site.Post("/Reports/" & controller & "/AccountingEntry", "DivisionID", "1",
+                        "StartDate", "03/01/2026", "StopDate", "03/31/2026", "ProgramGroupID", "0"))
+        Site.Post("/Reports/" & controller & "/SaveAccounting/1", {"FiscalYear", "07/01/2025", "ProgramGroupID", "0"}.Concat(accounting).ToArray())
+    End Sub
+
+    ''' <summary>The criteria of the FENVARIO reports for our provider in March 2026; DataSource 0 counts the days scheduled, 1 those attended.</summary>
+    Private Function Fenvario(controller As String, action As String, dataSource As String) As String
+        Return Report("/Reports/" & controller & "/" & action, "DivisionID", "1", "StartDate", "03/01/2026", "StopDate", "03/31/2026", "AgencyOwnedCenter", "1",
+                      "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "ClassroomID", "0", "DataSource", dataSource, "ChildID", "0",
+                      "Certified", "2", "TANF", "2", "SortBy", "0", "GroupByClassroom", "0")
+    End Function
+
+    <Fact>
+    Public Sub J166_FENVARIO8501DortanorWithHeaderAndAccounting()
+        SaveHeaderAndAccounting("FENVARIO8501DORTANORReport", "SectionIIIHeadStartPrior", "100", "SectionIIIHeadStartCurrent", "25.5",
+                                "SectionIVCertificatedSalariesCurrent", "1000", "SectionIVClassifiedSalariesCurrent", "500", "SectionIVIndirectCostsPercentage", "12.5")
+        ' Scheduled: 42 weekdays in January and February (the fiscal year before March), 22 in March; Head Start 100 + 25.50.
+        AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayReport", "0"), "Agency " & T, "County " & T, "42", "22", "100.0000", "125.5000")
+        ' Attended in March: a full-time day (8 hours) and a three-quarter day (5 hours).
+        AssertPdf(Fenvario("FENVARIO8501DORTANORReport", "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000", "5.0000", "Attended")
+        Assert.Equal("125.5000,1500.0000,0.1250", Sql("SELECT concat_ws(',', ""SectionIIITotalRevenueTotal"", ""SectionIVTotalStaffCostCurrent"", ""SectionIVIndirectCostsPercentage"") " &
+                     "FROM ""srptFENVARIO8501DORTANOR""('2026-03-01', '2026-03-31', 1, 1, 0, 0, " & Prov & ", 0, false, false)"))
+        ' The county layouts (FENVARIO8501Format 2 to 4) run the county procedures on the same rows.
+        For Each county In {"2", "3", "4"}
+            AssertPdf(WithOption("FENVARIO8501Format", county, Function() Fenvario("FENVARIO8501DORTANORReport", "DisplayReport", "0")), "42", "22")
+        Next
+        Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FENVARIO8501DORTANORReport/DisplayReport", "DivisionID", "1",
+                        "StartDate", "03/31/2026", "StopDate", "03/01/2026", "AgencyOwnedCenter", "1", "DataSource", "0"))
+    End Sub
+
+    <Fact>
+    Public Sub J167_FENVARIO8501()
+        SaveHeaderAndAccounting("FENVARIO8501Report", "SectionIIITransferFromReserveGeneralCurrent", "40", "SectionIIITransferFromReserveProfessionalDevelopmentCurrent", "2")
+        AssertPdf(Fenvario("FENVARIO8501Report", "DisplayReport", "0"), "Agency " & T, "42", "22", "40.0000", "42.0000")
+        ' Scheduled in March: 21 full-time days and the three-quarter one attended.
+        AssertPdf(Fenvario("FENVARIO8501Report", "DisplayDetailReport", "0"), "Kid" & T & ", Kim", "21")
+    End Sub
+
+    <Fact>
+    Public Sub J168_FENVARIO9500AP()
+        ' Our family alone in a division of its own, in Stage 2 from Stage 1, its Stage 2 ending in May.
+        Dim division = Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & ", ""Stage1Date"" = '2024-01-01', ""Stage2Date"" = '2025-01-01', ""Stage2Stop"" = '2026-05-31' WHERE ""FamilyID"" = " & Fam)
+        ' February's payment (1234.56, one child) is in the fiscal year before March; the child's Stage 2 times out in the third month.
+        AssertPdf(Report("/Reports/FENVARIO9500APReport/DisplayReport", "DivisionID", division.ToString(), "Month", "3", "Year", "2026", "DataSource", "1"),
+                  "3/31", "1234.5600")
+        Assert.Equal("1234.5600,0,1,1,1", Sql("SELECT concat_ws(',', ""Stage2PaymentPrior"", ""Stage2PaymentCurrent"", ""Stage2TransferFromStage1Prior"", " &
+                     """Stage2PaymentChildrenPrior"", ""Stage2ChildrenTimeOutMonth3"") FROM ""srptFENVARIO9500AP""(" & division & ", '2026-03-01', '2026-03-31', 1, false)"))
+    End Sub
+
+    <Theory>
+    <InlineData("FENVARIO9500AttendanceReport")>
+    <InlineData("FENVARIO9500DORTANORReport")>
+    Public Sub J169_J170_FENVARIO9500(controller As String)
+        SaveHeaderAndAccounting(controller, "SectionIIIHeadStartCurrent", "7.25")
+        AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
+        AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
+        AssertPdf(WithOption("FENVARIO9500Format", "2", Function() Fenvario(controller, "DisplayReport", "0")), "42", "22")
+    End Sub
+    ''' <summary>Sets a system option (made when missing) while a report runs, then puts it back (or removes it).</summary>
+    Private Function WithOption(name As String, value As String, run As Func(Of String)) As String
+        Dim old = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "'")
+        Sql("INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") SELECT '" & name & "', '" & value & "' WHERE NOT EXISTS (SELECT 1 FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "')")
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & value & "' WHERE ""OptionName"" = '" & name & "'")
+        Try
+            Return run()
+        Finally
+            If old Is Nothing Then Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = '" & name & "'") Else Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & old.ToString() & "' WHERE ""OptionName"" = '" & name & "'")
+        End Try
+    End Function
+
+    <Fact>
+    Public Sub J156_FeeStatementAgencyLayouts()
+        ' Every layout the option FamilyFeeStatement names (1 to 23) prints our family's March statement.
+        For layout = 1 To 23
+            Dim file = WithOption("FamilyFeeStatement", layout.ToString(), Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1",
+                "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3", "StartDate", "03/01/2026", "StopDate", "03/31/2026",
+                "FamilyTerminationStatus", "1", "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
+            Assert.True(file.StartsWith("%PDF") AndAlso file.ToUpper().Contains(("Fam" & T).ToUpper()), "layout " & layout)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J152_J179_ReceiptAndHourlyCountAgencyLayouts()
+        AssertPdf(WithOption("FamilyFeeReceiptFormat", "2", Function() Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1",
+                  "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026")), "Pat Fam" & T, "99-" & T, "RECEIPT")
+        For Each layout In {"1", "2", "3"}
+            AssertPdf(WithOption("HourlyChildCountFormat", layout, Function() Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1",
+                      "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0")),
+                      "Room " & T, "Kid" & T & ", Kim", "Monday")
+        Next
+        ' The SelvaVex summary (ReportFormat 1): the classroom's children in each half hour, 1 from 8:00 to 15:30.
+        Assert.Equal("0,1,1,0", Sql("SELECT concat_ws(',', ""_730"", ""_800"", ""_1530"", ""_1600"") FROM ""srptHourlyChildCount_SelvaVex_Summary""(1, " & Prov &
+                     ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+    <Fact>
+    Public Sub J160_NoticeLayoutsByTypeAndOption()
+        Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        ' The DALLAFEN default determination (ST110) prints the form's own fields, kept in its table.
+        Sql("INSERT INTO ""tlnkFamilyNOA_DALLAFEN_Default_ST110"" (""FamilyNOAID"", ""EnclosedCalWORKsAgreement"", ""RequestReffered"", ""RequestHandlerName"", " &
+            """RequestAdditionInformation"") VALUES (" & noa & ", false, true, 'Handler " & T & "', false)")
+        Dim flags = {"InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange", "DelinquentFee", "Referral",
+                     "Ineligibility", "ReqRcpt", "ReqChange", "Checklist"}
+        ' Notice type, the option that picks its layout, the option's value, the flag the notice carries.
+        Dim cases As New List(Of String())
+        For Each f In {"7", "2", "1", "6"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", f, "InitialApproval"}) : Next
+        For Each f In {"InitialApproval", "Change", "DelinquentFee", "Denied", "Recertification", "Terminated"} : cases.Add({"1", "FamilyNOAFormatZENROVEX", "10", f}) : Next
+        For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "ReqRcpt", "ReqChange", "Checklist", "PaymentChange", "Referral", "Ineligibility"}
+            cases.Add({"2", "FamilyNOAFormatDALLAFEN", "8", f})
+        Next
+        For Each d In {"9", "5"}
+            For Each f In {"Change", "Denied", "InitialApproval", "Terminated", "Determination", "PaymentChange", "Referral", "Ineligibility"}
+                cases.Add({"2", "FamilyNOAFormatDALLAFEN", d, f})
+            Next
+        Next
+        cases.AddRange({({"2", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"2", "FamilyNOAFormatDALLAFEN", "3", "Change"}),
+                        ({"3", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "9", "InitialApproval"}),
+                        ({"4", "FamilyNOAFormatDALLAFEN", "11", "InitialApproval"}), ({"4", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"}),
+                        ({"5", "FamilyNOAFormatDALLAFEN", "0", "InitialApproval"})})
+        For Each c In cases
+            Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = " & c(0) & ", " & String.Join(", ", flags.Select(Function(f) """" & f & """ = " & (f = c(3)).ToString())) &
+                " WHERE ""FamilyNOAID"" = " & noa)
+            Dim file = WithOption(c(1), c(2), Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()))
+            Assert.True(file.StartsWith("%PDF"), String.Join(" ", c) & ": " & file.Substring(0, Math.Min(300, file.Length)))
+            If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
+        Next
+    End Sub
+    <Fact>
+    Public Sub J160_BulkNoticesAndSignature()
+        ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.
+        Assert.Contains("name=""CalledFrom"" value=""ARAging""", Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging"))
+        AssertPdf(Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026",
+                       "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
+                       "GivenDate", "03/31/2026", "NOAText", "Owed " & T, "DelinquentFee", "true", "Mailed", "true"), "Pat Fam" & T, "Owed " & T)
+        Assert.Equal(1, CInt(Sql("SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & Fam & " AND ""NOAText"" = 'Owed " & T & "' AND ""DelinquentFee""")))
+        ' The signature is kept for the notice printed last in the session.
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1")
+        Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())
+        Assert.Contains("SaveSignature", Site.GetPage("/Reports/FamilyNOAReport/SignatureCriteriaForm"))
+        Assert.Contains("Success", Site.Post("/Reports/FamilyNOAReport/SaveSignature", "Signature", "data:image/png;base64,iVBORw0KGgo" & T))
+        Assert.Equal("data:image/png;base64,iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tlnkFamilyNOAImage"" WHERE ""FamilyNOAID"" = " & noa))
     End Sub
 End Class

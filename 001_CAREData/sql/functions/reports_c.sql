@@ -282,20 +282,19 @@ LANGUAGE sql STABLE AS $$
     FROM d ORDER BY d."ChildName", d."InvoiceID"
 $$;
 
--- Each weekday of the range, each child scheduled in the classroom (SortBy: the child's name; SortBy 1 sorts by the
--- start time) with a 1 in every half-hour from 7:30 to 22:00 that the schedule's hours cover; ChildCount is the
--- day's children in the classroom, MaximumEnrollment the classroom's. AgencyOwnedCenter 1 keeps agency-owned centers.
-CREATE OR REPLACE FUNCTION "srptHourlyChildCount_Default"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
-    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
-RETURNS TABLE ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
-               "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint,
-               "FooterFlag" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer,
-               "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer,
-               "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer,
-               "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer,
-               "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer)
-LANGUAGE sql STABLE AS $$
+-- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
+-- each child scheduled then in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each half
+-- hour from 6:30 to 22:00 that its schedule covers, the classroom's count of children that day, its primary teacher,
+-- and (HasService) whether any child of the classroom is there in that half hour; SortBy 1 orders the children by
+-- start time. db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
+CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
+    "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
+    "TeacherName" text, "ChildTeacherName" text,
+    "_630" integer, "_700" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer, "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer, "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer, "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer, "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer,
+    "HasService_630" integer, "HasService_700" integer, "HasService_730" integer, "HasService_800" integer, "HasService_830" integer, "HasService_900" integer, "HasService_930" integer, "HasService_1000" integer, "HasService_1030" integer, "HasService_1100" integer, "HasService_1130" integer, "HasService_1200" integer, "HasService_1230" integer, "HasService_1300" integer, "HasService_1330" integer, "HasService_1400" integer, "HasService_1430" integer, "HasService_1500" integer, "HasService_1530" integer, "HasService_1600" integer, "HasService_1630" integer, "HasService_1700" integer, "HasService_1730" integer, "HasService_1800" integer);
+CREATE OR REPLACE FUNCTION "rptcHourlyChildCount"(div integer, prov integer, cls integer, center integer, ds timestamp, de timestamp, sortby integer)
+RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     WITH k AS (
         SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", cl."MaximumEnrollment", g::timestamp d,
                c."LastName" || ', ' || c."FirstName" "Child", min(sd."StartTime"::time) t1, max(sd."StopTime"::time) t2
@@ -305,24 +304,49 @@ LANGUAGE sql STABLE AS $$
         JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
-        CROSS JOIN generate_series(greatest("criStartDate", s."StartDate")::date, least("criStopDate", coalesce(s."StopDate", "criStopDate"))::date, interval '1 day') g
+        CROSS JOIN generate_series(greatest(ds, s."StartDate")::date, least(de, coalesce(s."StopDate", de))::date, interval '1 day') g
         WHERE extract(isodow FROM g) < 6 AND sd."StartTime" IS NOT NULL AND sd."StopTime" IS NOT NULL
-          AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
-          AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")
-        GROUP BY 1, 2, 3, 4, 5, 6, 7)
-    SELECT 1, k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."MaximumEnrollment", k.d, to_char(k.d, 'FMDay'), k."Child",
-           count(*) OVER (PARTITION BY k."ClassroomID", k.d), 0,
-           (t1 <= '07:30' AND t2 > '07:30')::int, (t1 <= '08:00' AND t2 > '08:00')::int, (t1 <= '08:30' AND t2 > '08:30')::int,
-           (t1 <= '09:00' AND t2 > '09:00')::int, (t1 <= '09:30' AND t2 > '09:30')::int, (t1 <= '10:00' AND t2 > '10:00')::int,
-           (t1 <= '10:30' AND t2 > '10:30')::int, (t1 <= '11:00' AND t2 > '11:00')::int, (t1 <= '11:30' AND t2 > '11:30')::int,
-           (t1 <= '12:00' AND t2 > '12:00')::int, (t1 <= '12:30' AND t2 > '12:30')::int, (t1 <= '13:00' AND t2 > '13:00')::int,
-           (t1 <= '13:30' AND t2 > '13:30')::int, (t1 <= '14:00' AND t2 > '14:00')::int, (t1 <= '14:30' AND t2 > '14:30')::int,
-           (t1 <= '15:00' AND t2 > '15:00')::int, (t1 <= '15:30' AND t2 > '15:30')::int, (t1 <= '16:00' AND t2 > '16:00')::int,
-           (t1 <= '16:30' AND t2 > '16:30')::int, (t1 <= '17:00' AND t2 > '17:00')::int, (t1 <= '17:30' AND t2 > '17:30')::int,
-           (t1 <= '18:00' AND t2 > '18:00')::int, (t1 <= '18:30' AND t2 > '18:30')::int, (t1 <= '19:00' AND t2 > '19:00')::int,
-           (t1 <= '19:30' AND t2 > '19:30')::int, (t1 <= '20:00' AND t2 > '20:00')::int, (t1 <= '20:30' AND t2 > '20:30')::int,
-           (t1 <= '21:00' AND t2 > '21:00')::int, (t1 <= '21:30' AND t2 > '21:30')::int, (t1 <= '22:00' AND t2 > '22:00')::int
-    FROM k ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN "criSortBy" = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+          AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
+          AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls) AND (center <> 1 OR pr."AgencyOwnedCenter")
+        GROUP BY 1, 2, 3, 4, 5, 6, 7),
+    h AS (SELECT (x / 100) * interval '1 hour' + (x % 100) * interval '1 minute' t, '_' || x n
+          FROM unnest(ARRAY[630, 700, 730, 800, 830, 900, 930, 1000, 1030, 1100, 1130, 1200, 1230, 1300, 1330, 1400, 1430, 1500, 1530, 1600, 1630, 1700, 1730, 1800, 1830, 1900, 1930, 2000, 2030, 2100, 2130, 2200]) x)
+    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", jsonb_build_object('TypeID', 1, 'ProviderID', k."ProviderID",
+               'ProviderName', k."ProviderName", 'ClassroomID', k."ClassroomID", 'ClassName', k."ClassName", 'MaximumEnrollment', k."MaximumEnrollment",
+               'CalendarDate', k.d, 'DayDate', to_char(k.d, 'FMDay'), 'SortBy', k."Child", 'ChildCount', count(*) OVER (PARTITION BY k."ClassroomID", k.d),
+               'FooterFlag', 0, 'TeacherName', te.n, 'ChildTeacherName', k."Child")
+           || (SELECT jsonb_object_agg(h.n, (k.t1 <= h.t::time AND k.t2 > h.t::time)::int)
+                      || jsonb_object_agg('HasService' || h.n, EXISTS (SELECT 1 FROM k k2 WHERE k2."ClassroomID" = k."ClassroomID" AND k2.d = k.d
+                                                                     AND k2.t1 <= h.t::time AND k2.t2 > h.t::time)::int) FROM h))).*
+    FROM k
+    LEFT JOIN LATERAL (SELECT t."FirstName" || ' ' || t."LastName" n FROM "tblClassroomTeacher" t WHERE t."ClassroomID" = k."ClassroomID"
+                       AND coalesce(t."StartDate", '-infinity') <= k.d AND coalesce(t."StopDate", 'infinity') >= k.d
+                       ORDER BY t."PrimaryTeacher" DESC LIMIT 1) te ON true
+    ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN sortby = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+$$;
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptHourlyChildCount_Default', 'srptHourlyChildCount_Beanstalk', 'srptHourlyChildCount_ElmeVik', 'srptHourlyChildCount_SelvaVex'] LOOP
+        -- The standard layout once returned its own table: made again with the shared row.
+        EXECUTE format('DROP FUNCTION IF EXISTS %I(integer, integer, integer, integer, timestamp, timestamp, integer)', n);
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
+            "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+            RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $f$ SELECT * FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID",
+            "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") $f$', n);
+    END LOOP;
+END
+$$;
+-- The SelvaVex summary: the children of each classroom and day in each half hour.
+CREATE OR REPLACE FUNCTION "srptHourlyChildCount_SelvaVex_Summary"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
+    "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
+RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
+    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", (array_agg(to_jsonb(r)))[1] || (SELECT jsonb_object_agg(key, v) FROM (
+               SELECT key, sum(value::int) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
+    FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") r
+    GROUP BY r."ProviderName", r."ClassName", r."ClassroomID", r."CalendarDate"
+    ORDER BY r."ProviderName", r."ClassName", r."CalendarDate"
 $$;
 
 -- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.
@@ -1056,7 +1080,8 @@ $$;
 -- (PriorCharges, on the first line: the lines before StartDate); each line's charge (CurrentCharges, summed by the
 -- report); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
 -- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
--- Paperless 1 or 0 the families that take paperless statements or not, 2 all.
+-- Paperless 1 or 0 the families that take paperless statements or not, 2 all. (The line's provider and child serve
+-- the agencies' layouts below.)
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
     "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL,
     "criTransactionTypeID" integer DEFAULT 0, "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
@@ -1067,7 +1092,8 @@ RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "FamilyAddress" text, "Fam
                "SpecialistName" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text, "ACity" text, "AState" text,
                "AZipCode" text, "AgencyCityStZip" text, "StatementStart" timestamp, "StatementStop" timestamp, "ProgramID" integer,
                "InvoiceID" integer, "InvoiceDate" timestamp, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric,
-               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text)
+               "Balance" numeric, "PriorCharges" numeric, "CurrentCharges" numeric, "PaymentPlanDate" timestamp, "PaymentPlanText" text,
+               "ProviderID" integer, "ChildID" integer)
 LANGUAGE sql STABLE AS $$
     WITH l AS (
         SELECT l.*, coalesce(l."InvoiceDate", l."LedgerDate") d FROM "tblARLedger" l
@@ -1096,7 +1122,8 @@ LANGUAGE sql STABLE AS $$
            l."Total" + CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
            CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
            CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, f."PaymentPlanDate",
-           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END
+           CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END,
+           l."ProviderID", l."ChildID"
     FROM fam f
     JOIN l ON l."FamilyID" = f."FamilyID" AND l.d BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
     LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
@@ -1109,7 +1136,8 @@ $$;
 -- and classroom asked for), one row a child (DetailType 1: name, foster) and one a parent (DetailType 2: name and the
 -- monthly income of the family's latest income record by then, by source: wages, child support, social security,
 -- other), with the household size and income and the food program band they fall in (tlkpFoodProgramEligibility:
--- Free, Reduced, else Ineligible). ExcludeNoIncomeFamilies leaves out families with no income.
+-- Free, Reduced, else Ineligible). ExcludeNoIncomeFamilies leaves out families with no income. The header (HDR_) is the
+-- family division's saved application header.
 CREATE OR REPLACE FUNCTION "srptFoodProgramApplication"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
     "criChildID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
     "criExcludeNoIncomeFamilies" boolean DEFAULT false)
@@ -1118,7 +1146,8 @@ RETURNS TABLE ("FamilyID" integer, "ReportYear" integer, "Spanish" boolean, "Pri
                "TotalHouseHoldIncome" numeric, "WaiveFoodProgramEligibility" integer, "FoodProgramFree" integer, "FoodProgramReduced" integer,
                "FoodProgramIneligible" integer, "HasFosterChild" integer, "AllFosterChild" integer, "DetailType" integer, "ChildID" integer,
                "MemberFirstName" text, "MemberLastName" text, "MemberMiddleInitial" text, "MemberName" text, "FosterChild" integer, "FosterChildNo" integer,
-               "WorkerIncome" numeric, "ChildSupportIncome" numeric, "SSIncome" numeric, "OtherIncome" numeric)
+               "WorkerIncome" numeric, "ChildSupportIncome" numeric, "SSIncome" numeric, "OtherIncome" numeric,
+               "HDR_CenterName" text, "HDR_Address" text, "HDR_City" text, "HDR_ZipCode" text, "HDR_PhoneNumber" text)
 LANGUAGE sql STABLE AS $$
     WITH kids AS (
         SELECT DISTINCT c.* FROM "tblChild" c
@@ -1166,8 +1195,9 @@ LANGUAGE sql STABLE AS $$
            (f.band = 'F')::int, (f.band = 'R')::int, (coalesce(f.band, '') NOT IN ('F', 'R'))::int, coalesce(f.anyfoster, false)::int,
            coalesce(f.allfoster, false)::int,
            m.dt, m."ChildID", m.fn, m.ln, m.mi, trim(m.fn || ' ' || coalesce(m.mi || '. ', '') || m.ln),
-           m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o
+           m.foster::int, (NOT m.foster)::int, m.w, m.cs, m.ss, m.o, hd."CenterName", hd."Address", hd."City", hd."ZipCode", hd."PhoneNumber"
     FROM fam f JOIN members m ON m."FamilyID" = f."FamilyID"
+    LEFT JOIN "tblFoodProgramApplicationReport_Header" hd ON hd."DivisionID" = f."DivisionID"
     ORDER BY f."PrimaryLastName", f."FamilyID", m.dt, m.ln, m.fn
 $$;
 
@@ -1196,4 +1226,886 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR coalesce(pr."AgencyOwnedCenter", false) = ("criAgencyOwnedCenter" = 1))
     ) x
     ORDER BY x."ProviderName", x."ClassName", x."BusinessWeekStart", CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
+$$;
+
+-- Family notices of action (J160). A notice (tlnkFamilyNOA) with its family's name and addresses (the mailing address
+-- where one is kept), the agency's (the first) appeal and hearing addresses, the notice's specialist, the family's
+-- eligibilities and need statuses in force on the effective date (flags by their names), the fee of the family's
+-- income record then (full/part time, by the fee schedule in force for its size and income) and its signature.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Default"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyID" integer, "TrackingNumber" text, "EffectiveDate" timestamp, "GiveDate" timestamp,
+               "FamilyName" text, "SecondaryName" text, "StreetAddress" text, "CityState" text, "ZipCode" text, "PrimaryHomePhone" text,
+               "AppealDate1" timestamp, "AppealDate2" timestamp, "CertStartDate" timestamp, "InitialApproval" boolean, "Denied" boolean,
+               "Change" boolean, "Terminated" boolean, "DelinquentFee" boolean, "Given" boolean, "Mailed" boolean, "CertifiedMail" boolean,
+               "OtherDistribution" boolean, "OtherDistributionDesc" text, "HoursText" text, "NOAText" text, "ActionJustification" text,
+               "FamilyFeeType" integer, "PartTimeFee" numeric, "FullTimeFee" numeric, "HourlyFee" numeric, "FeeRateType" text,
+               "FeeRateTypeSpanish" text, "AgencyName" text, "Specialist" text, "HearingAgencyName" text, "HearingAgencyStreetAddress" text,
+               "HearingAgencyCityState" text, "HearingAgencyZip" text, "AppealsContact" text, "AppealsContactInfo" text,
+               "AppealsContactPhone" text, "AppealsContactExtension" text, "HearingAgencyStreetAddress_ZALDEMEX" text,
+               "HearingAgencyCityState_ZALDEMEX" text, "HearingAgencyZip_ZALDEMEX" text, "AppealsContact_ZALDEMEX" text,
+               "AppealsContactPhone_ZALDEMEX" text, "AppealsFax_ZALDEMEX" text, "AppealsEmail_ZALDEMEX" text, "StateDepartment_ZALDEMEX" text,
+               "StateDepartmentDivision_ZALDEMEX" text, "EligibleCPS" boolean, "EligibleCurrentAid" boolean, "EligibleIncome" boolean,
+               "EligibleRisk" boolean, "EligibleHomeless" boolean, "NeedCPS" boolean, "NeedRisk" boolean, "NeedHousing" boolean,
+               "NeedTraining" boolean, "NeedEmployment" boolean, "NeedIncapacitated" boolean, "Image" text)
+LANGUAGE sql STABLE AS $$
+    SELECT n."FamilyNOAID", f."FamilyID", n."TrackingNumber", n."EffectiveDate", n."GiveDate",
+           trim(f."PrimaryFirstName" || ' ' || f."PrimaryLastName"), nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN concat_ws(' ', f."MailAddress1", f."MailAddress2") ELSE concat_ws(' ', f."Address1", f."Address2") END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailCity" || ', ' || f."MailState" ELSE f."City" || ', ' || f."State" END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END, f."PrimaryHomePhone",
+           n."AppealDate", n."AppealDate", f."CertStartDate", coalesce(n."InitialApproval", false), coalesce(n."Denied", false),
+           coalesce(n."Change", false), coalesce(n."Terminated", false), coalesce(n."DelinquentFee", false), coalesce(n."Given", false),
+           coalesce(n."Mailed", false), coalesce(n."CertifiedMail", false), coalesce(n."OtherDistribution", false), n."OtherDistributionDesc",
+           coalesce(n."HoursText", ''), n."NOAText", n."ActionJustification",
+           h."FamilyFeeType", ff."PTFee", ff."FTFee", ff."HourlyFee", rt."RateType", rt."RateType",
+           a."AgencyName", sp."FirstName" || ' ' || sp."LastName", coalesce(a."AgencyHearingName", a."AgencyName"),
+           concat_ws(' ', a."HearingAddress1", a."HearingAddress2"), a."HearingCity" || ', ' || a."HearingState", a."HearingZipCode",
+           a."AppealsContact", concat_ws(' ', a."AppealsContact", a."AppealsContactPhone"), a."AppealsContactPhone", a."AppealsContactExtension",
+           concat_ws(' ', a."HearingAddress1_ZALDEMEX", a."HearingAddress2_ZALDEMEX"), a."HearingCity_ZALDEMEX" || ', ' || a."HearingState_ZALDEMEX",
+           a."HearingZipCode_ZALDEMEX", a."AppealsContact_ZALDEMEX", a."AppealsContactPhone_ZALDEMEX", a."AppealsFax-ZALDEMEX",
+           a."AppealsEmail_ZALDEMEX", a."StateDepartment_ZALDEMEX", a."StateDivision_ZALDEMEX",
+           coalesce(el.cps, false), coalesce(el.aid, false), coalesce(el.income, false), coalesce(el.risk, false), coalesce(el.homeless, false),
+           coalesce(nd.cps, false), coalesce(nd.risk, false), coalesce(nd.housing, false), coalesce(nd.training, false),
+           coalesce(nd.employment, false), coalesce(nd.incapacitated, false), im."Image"
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" x WHERE x."FamilyID" = f."FamilyID" AND x."EffectiveDate" <= coalesce(n."EffectiveDate", now())
+                       ORDER BY x."EffectiveDate" DESC LIMIT 1) h ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tsysFamilyFee" x WHERE x."FamilySize" = h."Size" AND x."FamilyIncome" <= coalesce(h."IncomeTotal", 0)
+                       AND x."EffectiveDate" <= h."EffectiveDate" ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) ff ON true
+    LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = ff."RateTypeID"
+    LEFT JOIN LATERAL (SELECT bool_or(e."Eligibility" ~* 'protective|cps') cps, bool_or(e."Eligibility" ~* 'aid|calworks|tanf') aid,
+                              bool_or(e."Eligibility" ~* 'income') income, bool_or(e."Eligibility" ~* 'risk') risk,
+                              bool_or(e."Eligibility" ~* 'homeless') homeless
+                       FROM "tlnkFamilyEligibility" x JOIN "tlkpEligibility" e ON e."EligibilityID" = x."EligibilityID"
+                       WHERE x."FamilyID" = f."FamilyID" AND coalesce(x."StartDate", '-infinity') <= coalesce(n."EffectiveDate", now())
+                         AND coalesce(x."StopDate", 'infinity') >= coalesce(n."EffectiveDate", now())) el ON true
+    LEFT JOIN LATERAL (SELECT bool_or(s."NeedStatus" ~* 'protective|cps') cps, bool_or(s."NeedStatus" ~* 'risk') risk,
+                              bool_or(s."NeedStatus" ~* 'hous|homeless') housing, bool_or(s."NeedStatus" ~* 'train|educat|school') training,
+                              bool_or(s."NeedStatus" ~* 'employ|work') employment, bool_or(s."NeedStatus" ~* 'incapacit') incapacitated
+                       FROM "tlnkFamilyNeedStatus" x JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
+                       WHERE x."FamilyID" = f."FamilyID" AND coalesce(x."StartDate", '-infinity') <= coalesce(n."EffectiveDate", now())
+                         AND coalesce(x."StopDate", 'infinity') >= coalesce(n."EffectiveDate", now())) nd ON true
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tlnkFamilyNOAImage" i WHERE i."FamilyNOAID" = n."FamilyNOAID" ORDER BY i."EntryDate" DESC LIMIT 1) im ON true
+    WHERE n."FamilyNOAID" = "criNOAID"
+$$;
+
+-- The schedules a notice names (tlnkFamilyNOAChildSchedule): each child's schedule with its program, provider and
+-- hours a weekday, regular and vacation (payment type 02); a variable schedule says so in place of its days.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ChildSchedule"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "ProgramName" text, "ProgramCode" text, "ProviderName" text, "LOA" boolean,
+               "NOACode" text, "RegularHours" text, "VacationHours" text,
+               "rSunHours" numeric, "rMonHours" numeric, "rTueHours" numeric, "rWedHours" numeric, "rThuHours" numeric, "rFriHours" numeric,
+               "rSatHours" numeric, "vSunHours" numeric, "vMonHours" numeric, "vTueHours" numeric, "vWedHours" numeric, "vThuHours" numeric,
+               "vFriHours" numeric, "vSatHours" numeric)
+LANGUAGE sql STABLE AS $$
+    WITH d AS (
+        SELECT s."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName" nm, c."BirthDate" bd, coalesce(c."LOA", false) loa,
+               p."ProviderName" pn, pr."ProgramName" prn, pr."ProgramCode" prc, pt."PaymentTypeCode" = '02' vac, coalesce(sd."Variable", false) var, k wd,
+               CASE WHEN EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" x WHERE x."ScheduleDetailID" = sd."ScheduleDetailID" AND x."DayID" = k)
+                    THEN sd."Hours" ELSE 0 END h
+        FROM "tlnkFamilyNOAChildSchedule" ns
+        JOIN "tblSchedule" s ON s."ScheduleID" = ns."ScheduleID"
+        JOIN "tblChild" c ON c."ChildID" = s."ChildID"
+        JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+        JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+        LEFT JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID"
+        LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+        CROSS JOIN generate_series(1, 7) k
+        WHERE ns."FamilyNOAID" = "criNOAID")
+    SELECT nm, bd, min(prn), min(prc), pn, loa, NULL::text,
+           CASE WHEN bool_or(var AND NOT coalesce(vac, false)) THEN 'Variable' ELSE '' END, CASE WHEN bool_or(var AND vac) THEN 'Variable' ELSE '' END,
+           coalesce(sum(h) FILTER (WHERE wd = 1 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 2 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 3 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 4 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 5 AND NOT coalesce(vac, false)), 0), coalesce(sum(h) FILTER (WHERE wd = 6 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 7 AND NOT coalesce(vac, false)), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 1 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 2 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 3 AND vac), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 4 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 5 AND vac), 0), coalesce(sum(h) FILTER (WHERE wd = 6 AND vac), 0),
+           coalesce(sum(h) FILTER (WHERE wd = 7 AND vac), 0)
+    FROM d GROUP BY "ScheduleID", "ChildID", nm, bd, pn, loa
+    ORDER BY bd, nm
+$$;
+
+-- A family letter (NOA type 6): the notice's other text to the family's primary parent at its mailing address, from
+-- the notice's specialist, on the agency's (the first) letterhead with its logo.
+CREATE OR REPLACE FUNCTION "srptFamilyLetter"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("OtherText" text, "NOADate" timestamp, "GreetingHeader" text, "PrimaryFirstName" text, "PrimaryLastName" text,
+               "StreetAddress" text, "CityState" text, "ZipCode" text, "FamilyPhoneNumber" text, "FirstName" text, "LastName" text,
+               "SpecialistTitle" text, "Phone" text, "SpecialistPhone" text, "SpecialistEmail" text, "AgencyName" text,
+               "AgencyAddress1" text, "AgencyAddress2" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+               "AgencyPhoneNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(n."OtherText", n."NOAText"), n."NOADate", 'Dear ' || trim(f."PrimaryFirstName" || ' ' || f."PrimaryLastName") || ':',
+           f."PrimaryFirstName", f."PrimaryLastName",
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN concat_ws(' ', f."MailAddress1", f."MailAddress2") ELSE concat_ws(' ', f."Address1", f."Address2") END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailCity" || ', ' || f."MailState" ELSE f."City" || ', ' || f."State" END,
+           CASE WHEN f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END, f."PrimaryHomePhone",
+           sp."FirstName", sp."LastName", sp."Title", sp."Phone", concat_ws(' x', sp."Phone", sp."Extension"), sp."Email",
+           a."AgencyName", a."Address1", a."Address2", a."City", a."State", a."ZipCode", a."Phone", ai."Image"
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."AgencyID" = a."AgencyID" ORDER BY i."AgencyImageID" LIMIT 1) ai ON true
+    WHERE n."FamilyNOAID" = "criNOAID"
+$$;
+
+-- FENVARIO 8501 and 9500 fiscal/attendance reports (J166-J170). One row shape serves the four layouts: a line of days
+-- of enrollment, then the accounting entered for the fiscal year (Prior/Current as entered, Total their sum, and the
+-- subtotals that the form adds up). db.sh drops the functions before loading, so the type is made again here.
+DROP TYPE IF EXISTS "rptcFENVARIOFiscalRow" CASCADE;
+CREATE TYPE "rptcFENVARIOFiscalRow" AS ( "Certified" boolean, "Section" text, "ChildHeader" text, "Description" text, "MentalHealthCare" boolean, 
+"AdjustmentFactor" numeric, "PriorPeriod" bigint, "DaysOfEnrollment" bigint, "MonthEnding" text, "YearEnding" text, "PriorPeriodDaysOfOperation" 
+bigint, "CurrentDaysOfOperation" bigint, "TotalDaysOfOperation" bigint, "PriorPeriodDaysOfAttendance" bigint, "CurrentDaysOfAttendance" bigint, 
+"TotalDaysOfAttendance" bigint, "GrandTotalPriorDaysOfOperation" bigint, "GrandTotalCurrentDaysOfOperation" bigint, "GrandTotalDaysOfOperation" 
+bigint, "GrandTotalPriorDaysOfAttendance" bigint, "GrandTotalCurrentDaysOfAttendance" bigint, "GrandTotalDaysOfAttendance" bigint, 
+"SectionIIIRestrictedIncomeOtherDescription" text, "SectionIIIUnrestrictedIncomeOtherDescription" text, "SectionVOtherDescription" text, 
+"SectionVOther2Description" text, "SectionIVIndirectCostsPercentage" numeric, "SectionIVTotalStaffCostPrior" numeric, 
+"SectionIVTotalStaffCostCurrent" numeric, "SectionIVTotalStaffCostTotal" numeric, "SectionIIITransferFromReserveSubtotalPrior" numeric, 
+"SectionIIITransferFromReserveSubtotalCurrent" numeric, "SectionIIITransferFromReserveSubtotalTotal" numeric, 
+"SectionIIIRestrictedIncomeSubtotalPrior" numeric, "SectionIIIRestrictedIncomeSubtotalCurrent" numeric, "SectionIIIRestrictedIncomeSubtotalTotal" 
+numeric, "SectionIIIFamilyFeesForCertifiedChildrenPrior" numeric, "SectionIIIFamilyFeesForCertifiedChildrenCurrent" numeric, 
+"SectionIIIFamilyFeesForCertifiedChildrenTotal" numeric, "SectionIIIInterestEarnedOnChildDevPrior" numeric, 
+"SectionIIIInterestEarnedOnChildDevCurrent" numeric, "SectionIIIInterestEarnedOnChildDevTotal" numeric, "SectionIVStartUpExpensesPrior" numeric, 
+"SectionIVStartUpExpensesCurrent" numeric, "SectionIVStartUpExpensesTotal" numeric, "SectionIVTotalAdministrativeCostPrior" numeric, 
+"SectionIVTotalAdministrativeCostCurrent" numeric, "SectionIVTotalAdministrativeCostTotal" numeric, "SectionVTotalSupplementalRevenuePrior" numeric, 
+"SectionVTotalSupplementalRevenueCurrent" numeric, "SectionVTotalSupplementalRevenueTotal" numeric, "SectionVEnhancementFundingPrior" numeric, 
+"SectionVEnhancementFundingCurrent" numeric, "SectionVEnhancementFundingTotal" numeric, "SectionVITotalSupplementalExpensesPrior" numeric, 
+"SectionVITotalSupplementalExpensesCurrent" numeric, "SectionVITotalSupplementalExpensesTotal" numeric, "SectionVOtherPrior" numeric, 
+"SectionVOtherCurrent" numeric, "SectionVOtherTotal" numeric, "SectionVICertificatedSalariesPrior" numeric, "SectionVICertificatedSalariesCurrent" 
+numeric, "SectionVICertificatedSalariesTotal" numeric, "SectionVIClassifiedSalariesPrior" numeric, "SectionVIClassifiedSalariesCurrent" numeric, 
+"SectionVIClassifiedSalariesTotal" numeric, "SectionVIEmployeeBenefitsPrior" numeric, "SectionVIEmployeeBenefitsCurrent" numeric, 
+"SectionVIEmployeeBenefitsTotal" numeric, "SectionVIBooksAndSuppliesPrior" numeric, "SectionVIBooksAndSuppliesCurrent" numeric, 
+"SectionVIBooksAndSuppliesTotal" numeric, "SectionVIServicesAndOtherOperatingExpensesPrior" numeric, 
+"SectionVIServicesAndOtherOperatingExpensesCurrent" numeric, "SectionVIServicesAndOtherOperatingExpensesTotal" numeric, 
+"SectionVIEquipmentCapitalOutlayPrior" numeric, "SectionVIEquipmentCapitalOutlayCurrent" numeric, "SectionVIEquipmentCapitalOutlayTotal" numeric, 
+"SectionVIDepreciationOrUseAllowancePrior" numeric, "SectionVIDepreciationOrUseAllowanceCurrent" numeric, "SectionVIDepreciationOrUseAllowanceTotal" 
+numeric, "SectionVIIndirectCostsPrior" numeric, "SectionVIIndirectCostsCurrent" numeric, "SectionVIIndirectCostsTotal" numeric, 
+"SectionVINonreimbursableCapitalOutlayPrior" numeric, "SectionVINonreimbursableCapitalOutlayCurrent" numeric, 
+"SectionVINonreimbursableCapitalOutlayTotal" numeric, "SectionVOther2Prior" numeric, "SectionVOther2Current" numeric, "SectionVOther2Total" numeric, 
+"SectionIIIFamilyFeesForNoncertifiedChildrenPrior" numeric, "SectionIIIFamilyFeesForNoncertifiedChildrenCurrent" numeric, 
+"SectionIIIFamilyFeesForNoncertifiedChildrenTotal" numeric, "SectionIIIChildNutritionProgramsPrior" numeric, 
+"SectionIIIChildNutritionProgramsCurrent" numeric, "SectionIIIChildNutritionProgramsTotal" numeric, 
+"SectionIIITransferFromReserveProfessionalDevelopmentPrior" numeric, "SectionIIITransferFromReserveProfessionalDevelopmentCurrent" numeric, 
+"SectionIIITransferFromReserveProfessionalDevelopmentTotal" numeric, "SectionIIICountyMaintenanceOfEffortPrior" numeric, 
+"SectionIIICountyMaintenanceOfEffortCurrent" numeric, "SectionIIICountyMaintenanceOfEffortTotal" numeric, "SectionIIIRestrictedIncomeOtherPrior" 
+numeric, "SectionIIIRestrictedIncomeOtherCurrent" numeric, "SectionIIIRestrictedIncomeOtherTotal" numeric, "SectionIVTotalReimbursableExpensesPrior" 
+numeric, "SectionIVTotalReimbursableExpensesCurrent" numeric, "SectionIVTotalReimbursableExpensesTotal" numeric, "SectionIVCertificatedSalariesPrior" 
+numeric, "SectionIVCertificatedSalariesCurrent" numeric, "SectionIVCertificatedSalariesTotal" numeric, "SectionIVClassifiedSalariesPrior" numeric, 
+"SectionIVClassifiedSalariesCurrent" numeric, "SectionIVClassifiedSalariesTotal" numeric, "SectionIVEmployeeBenefitsPrior" numeric, 
+"SectionIVEmployeeBenefitsCurrent" numeric, "SectionIVEmployeeBenefitsTotal" numeric, "SectionIVBooksAndSuppliesPrior" numeric, 
+"SectionIVBooksAndSuppliesCurrent" numeric, "SectionIVBooksAndSuppliesTotal" numeric, "SectionIVServicesAndOtherOperatingExpensesPrior" numeric, 
+"SectionIVServicesAndOtherOperatingExpensesCurrent" numeric, "SectionIVServicesAndOtherOperatingExpensesTotal" numeric, 
+"SectionIVOtherApprovedCapitalOutlayPrior" numeric, "SectionIVOtherApprovedCapitalOutlayCurrent" numeric, "SectionIVOtherApprovedCapitalOutlayTotal" 
+numeric, "SectionIVNewEquipmentPrior" numeric, "SectionIVNewEquipmentCurrent" numeric, "SectionIVNewEquipmentTotal" numeric, 
+"SectionIVEquipmentReplacementPrior" numeric, "SectionIVEquipmentReplacementCurrent" numeric, "SectionIVEquipmentReplacementTotal" numeric, 
+"SectionIVDepreciationOrUseAllowancePrior" numeric, "SectionIVDepreciationOrUseAllowanceCurrent" numeric, "SectionIVDepreciationOrUseAllowanceTotal" 
+numeric, "SectionIVIndirectCostsPrior" numeric, "SectionIVIndirectCostsCurrent" numeric, "SectionIVIndirectCostsTotal" numeric, 
+"SectionIVBudgetImpasseCreditPrior" numeric, "SectionIVBudgetImpasseCreditCurrent" numeric, "SectionIVBudgetImpasseCreditTotal" numeric, 
+"SectionIVDirectPaymentsToProvidersPrior" numeric, "SectionIVDirectPaymentsToProvidersCurrent" numeric, "SectionIVDirectPaymentsToProvidersTotal" 
+numeric, "SectionIIITransferFromReserveGeneralPrior" numeric, "SectionIIITransferFromReserveGeneralCurrent" numeric, 
+"SectionIIITransferFromReserveGeneralTotal" numeric, "SectionIIIHeadStartPrior" numeric, "SectionIIIHeadStartCurrent" numeric, 
+"SectionIIIHeadStartTotal" numeric, "SectionIIIUnrestrictedIncomeOtherPrior" numeric, "SectionIIIUnrestrictedIncomeOtherCurrent" numeric, 
+"SectionIIIUnrestrictedIncomeOtherTotal" numeric, "SectionIIITotalRevenuePrior" numeric, "SectionIIITotalRevenueCurrent" numeric, 
+"SectionIIITotalRevenueTotal" numeric, "SectionIIITransferFromReservePrior" numeric, "SectionIIITransferFromReserveCurrent" numeric, 
+"SectionIIITransferFromReserveTotal" numeric ); 
+DROP TYPE IF EXISTS "rptcFENVARIODetailRow" CASCADE;
+CREATE TYPE "rptcFENVARIODetailRow" AS ("ProviderID" integer, "ProviderName" text, "ProgramID" integer, "ClassroomID" integer,
+    "ChildName" text, "AgeGroup" text, "AgeGroupCode" text, "SpecialNeeds" text, "CareTimeCode" text, "EnrolledStatus" text,
+    "Certified" boolean, "TANF" boolean, "MentalHealthCare" boolean, "MentalHealthCareDescription" text, "AdjustmentFactor" numeric,
+    "Hours" numeric, "Month1" bigint, "Month2" bigint, "Month3" bigint, "Month4" bigint, "Month5" bigint, "Month6" bigint,
+    "CalculatedRevenue" numeric, "AgencyName" text, "Group1_ID" integer, "Group1_Value" text, "Group1_Header" text,
+    "Group2_ID" integer, "Group2_Value" text, "Group2_Header" text, "Group3_ID" integer, "Group3_Value" text, "Group3_Header" text,
+    "FilterDivision" text, "FilterStartDate" text, "FilterStopDate" text, "FilterAgencyOwned" text, "FilterProgramGroup" text,
+    "FilterProgram" text, "FilterProvider" text, "FilterClassroom" text, "FilterChildID" text, "FilterCertified" text,
+    "FilterSortChildBy" text, "FilterGroupByClassroom" text, "FilterTANF" text, "FilterTANFStartDate" text, "FilterTANFStopDate" text);
+
+-- The start of the fiscal year holding a date: the option ProjectionStart's month and day (July 1st without it), as
+-- CalculateFiscalYear keys the accounting entries.
+CREATE OR REPLACE FUNCTION "rptcFiscalStart"(d timestamp) RETURNS timestamp LANGUAGE sql STABLE AS $$
+    SELECT make_date(extract(year FROM d)::int - CASE WHEN extract(month FROM d) < extract(month FROM o) THEN 1 ELSE 0 END,
+                     extract(month FROM o)::int, extract(day FROM o)::int)::timestamp
+    FROM (SELECT coalesce((SELECT to_date("OptionValue", 'MM/DD/YYYY') FROM "tlkpOption" WHERE "OptionName" = 'ProjectionStart' LIMIT 1),
+                          DATE '2000-07-01') o) x
+$$;
+
+-- The scheduled weekdays (reports_a's rptaAttendanceDays) from the fiscal year's start to e of the children selected
+-- (AgencyOwnedCenter 1: agency-owned centers only), each with its family's certification, its classroom's mental
+-- health flag, its schedule's age group and the child's special need then (code, name, adjustment factor) and the
+-- CDE time category of the day (attended: its hours; else the schedule's).
+CREATE OR REPLACE FUNCTION "rptcFENVARIODays"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer, cls integer)
+RETURNS TABLE (d date, cur boolean, "ChildID" integer, "ProviderID" integer, "ProgramID" integer, "ClassroomID" integer, "Attended" boolean,
+               "Hours" numeric, cert boolean, onaid boolean, mh boolean, agcode text, agname text, needcode text, needname text, factor numeric, care text)
+LANGUAGE sql STABLE AS $$
+    SELECT x.d, x.d >= s::date, x."ChildID", x."ProviderID", x."ProgramID", x."ClassroomID", x."Attended", x."Hours",
+           coalesce(f."Certified", false), coalesce(f."OnAid", false), coalesce(cl."MentalHealthCare", false), ag."AgeGroupCode", ag."AgeGroup",
+           sn."SpecialNeedCode", sn."SpecialNeed", sn."AdjustmentFactor",
+           CASE WHEN h >= 10.5 THEN 'FTP' WHEN h >= 6.5 THEN 'FT' WHEN h >= 4 THEN 'TQT' ELSE 'HT' END
+    FROM "rptaAttendanceDays"("rptcFiscalStart"(s), e, div, 0, prov, cls, pg, prog, 1) x
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    JOIN "tblSchedule" sc ON sc."ScheduleID" = x."ScheduleID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    LEFT JOIN "tlkpAgeGroup" ag ON ag."AgeGroupID" = sc."AgeGroupID"
+    LEFT JOIN LATERAL (SELECT n.* FROM "tlnkChildSpecialNeed" cs JOIN "tlkpSpecialNeed" n ON n."SpecialNeedID" = cs."SpecialNeedID"
+                       WHERE cs."ChildID" = x."ChildID" AND x.d BETWEEN coalesce(cs."StartDate", '-infinity') AND coalesce(cs."StopDate", 'infinity')
+                       ORDER BY n."AdjustmentFactor" DESC NULLS LAST LIMIT 1) sn ON true
+    CROSS JOIN LATERAL (SELECT CASE WHEN x."Attended" THEN x."Hours"
+                                    ELSE (SELECT sd."Hours" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = x."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1) END h) hh
+    WHERE (coalesce(prog, 0) = 0 OR x."ProgramID" = prog) AND (coalesce(pg, 0) = 0 OR p."ProgramGroupID" = pg)
+      AND (coalesce(aoc, 0) <> 1 OR pr."AgencyOwnedCenter")
+$$;
+
+-- The fiscal report's rows: a line per family certification, category (the child's special need, else the schedule's
+-- age group), classroom mental health flag and adjustment factor with its days of enrollment before StartDate in the
+-- fiscal year and from StartDate to StopDate (attendance true: the days attended; false: the days scheduled), the
+-- days of operation (days any child attended) and of attendance, and the accounting (acc: the entry's row as json).
+CREATE OR REPLACE FUNCTION "rptcFENVARIOFiscal"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer,
+    cls integer, attendance boolean, acc jsonb)
+RETURNS SETOF "rptcFENVARIOFiscalRow" LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT * FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls) WHERE NOT coalesce(attendance, false) OR "Attended"),
+    tot AS (SELECT count(DISTINCT d) FILTER (WHERE NOT cur AND "Attended") po, count(DISTINCT d) FILTER (WHERE cur AND "Attended") co,
+                   count(*) FILTER (WHERE NOT cur AND "Attended") pa, count(*) FILTER (WHERE cur AND "Attended") ca
+            FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls)),
+    parts(n, c) AS (VALUES ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIIChildNutritionPrograms'), ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIICountyMaintenanceOfEffort'),
+        ('SectionIIIRestrictedIncomeSubtotal', 'SectionIIIRestrictedIncomeOther'), ('SectionIIITransferFromReserveSubtotal', 'SectionIIITransferFromReserveGeneral'),
+        ('SectionIIITransferFromReserveSubtotal', 'SectionIIITransferFromReserveProfessionalDevelopment'),
+        ('SectionIVTotalStaffCost', 'SectionIVCertificatedSalaries'), ('SectionIVTotalStaffCost', 'SectionIVClassifiedSalaries'), ('SectionIVTotalStaffCost', 'SectionIVEmployeeBenefits'),
+        ('SectionVTotalSupplementalRevenue', 'SectionVEnhancementFunding'), ('SectionVTotalSupplementalRevenue', 'SectionVOther'), ('SectionVTotalSupplementalRevenue', 'SectionVOther2')),
+    lines(n, c) AS (SELECT * FROM parts
+        UNION ALL SELECT 'SectionIIITotalRevenue', c FROM unnest(ARRAY['SectionIIIChildNutritionPrograms', 'SectionIIICountyMaintenanceOfEffort', 'SectionIIIRestrictedIncomeOther',
+            'SectionIIITransferFromReserve', 'SectionIIITransferFromReserveGeneral', 'SectionIIITransferFromReserveProfessionalDevelopment', 'SectionIIIFamilyFeesForCertifiedChildren',
+            'SectionIIIInterestEarnedOnChildDev', 'SectionIIIApportionmentPayments', 'SectionIIIFamilyFeesForNoncertifiedChildren', 'SectionIIIHeadStart', 'SectionIIIUnrestrictedIncomeOther']) c
+        UNION ALL SELECT 'SectionIVTotalReimbursableExpenses', c FROM unnest(ARRAY['SectionIVDirectPaymentsToProviders', 'SectionIVCertificatedSalaries', 'SectionIVClassifiedSalaries',
+            'SectionIVEmployeeBenefits', 'SectionIVBooksAndSupplies', 'SectionIVServicesAndOtherOperatingExpenses', 'SectionIVOtherApprovedCapitalOutlay', 'SectionIVNewEquipment',
+            'SectionIVEquipmentReplacement', 'SectionIVDepreciationOrUseAllowance', 'SectionIVStartUpExpenses', 'SectionIVIndirectCosts']) c
+        UNION ALL SELECT 'SectionVITotalSupplementalExpenses', c FROM unnest(ARRAY['SectionVICertificatedSalaries', 'SectionVIClassifiedSalaries', 'SectionVIEmployeeBenefits',
+            'SectionVIBooksAndSupplies', 'SectionVIServicesAndOtherOperatingExpenses', 'SectionVIEquipmentCapitalOutlay', 'SectionVIDepreciationOrUseAllowance',
+            'SectionVIIndirectCosts', 'SectionVINonreimbursableCapitalOutlay', 'SectionVIOther']) c),
+    a AS (SELECT coalesce(acc, '{}') || coalesce((SELECT jsonb_object_agg(l.n || p, (SELECT sum(coalesce((acc ->> (c || p))::numeric, 0)) FROM lines WHERE lines.n = l.n))
+                                                  FROM (SELECT DISTINCT n FROM lines) l, unnest(ARRAY['Prior', 'Current']) p), '{}') j),
+    acct AS (SELECT a.j || coalesce((SELECT jsonb_object_agg(left(k, -5) || 'Total', coalesce((a.j ->> k)::numeric, 0) + coalesce((a.j ->> (left(k, -5) || 'Current'))::numeric, 0))
+                                     FROM jsonb_object_keys(a.j) k WHERE k LIKE 'Section%Prior'), '{}') j FROM a)
+    SELECT (jsonb_populate_record(NULL::"rptcFENVARIOFiscalRow", acct.j || jsonb_build_object(
+               'Certified', l.cert, 'Section', l.sec, 'ChildHeader', '', 'Description', l.descr, 'MentalHealthCare', l.mh, 'AdjustmentFactor', l.factor,
+               'PriorPeriod', l.prior, 'DaysOfEnrollment', l.cur, 'MonthEnding', trim(to_char(e, 'Month')), 'YearEnding', to_char(e, 'YYYY'),
+               'PriorPeriodDaysOfOperation', tot.po, 'CurrentDaysOfOperation', tot.co, 'TotalDaysOfOperation', tot.po + tot.co,
+               'PriorPeriodDaysOfAttendance', tot.pa, 'CurrentDaysOfAttendance', tot.ca, 'TotalDaysOfAttendance', tot.pa + tot.ca,
+               'GrandTotalPriorDaysOfOperation', tot.po, 'GrandTotalCurrentDaysOfOperation', tot.co, 'GrandTotalDaysOfOperation', tot.po + tot.co,
+               'GrandTotalPriorDaysOfAttendance', tot.pa, 'GrandTotalCurrentDaysOfAttendance', tot.ca, 'GrandTotalDaysOfAttendance', tot.pa + tot.ca))).*
+    FROM (SELECT cert, coalesce(needcode, agcode, '00') sec, coalesce(needname, agname, 'Children') descr, mh, coalesce(factor, 1) factor,
+                 count(*) FILTER (WHERE NOT cur) prior, count(*) FILTER (WHERE cur) cur
+          FROM x GROUP BY 1, 2, 3, 4, 5) l, tot, acct
+    ORDER BY l.cert DESC, l.sec, l.mh, l.factor
+$$;
+
+-- The detail listing: a line per child, provider, program, classroom and CDE time category with its days in each of
+-- the six months of StartDate's term (January to June, or July to December; attendance true: attended; false: scheduled), hours, adjustment factor and the
+-- revenue they earn at the program's reimbursement rate; Certified and TANF 1/0 keep the certified / on-aid
+-- families or the others (2 all); grouped by provider, then classroom (GroupByClassroom 1) or program, then age group.
+CREATE OR REPLACE FUNCTION "rptcFENVARIODetail"(s timestamp, e timestamp, div integer, aoc integer, pg integer, prog integer, prov integer,
+    cls integer, child integer, certified integer, sortby integer, byclass integer, attendance boolean, tanf integer, ts timestamp, te timestamp)
+RETURNS SETOF "rptcFENVARIODetailRow" LANGUAGE sql STABLE AS $$
+    SELECT x."ProviderID", pr."ProviderName", x."ProgramID", x."ClassroomID", c."LastName" || ', ' || c."FirstName", x.agname, x.agcode, x.needcode,
+           x.care, CASE WHEN bool_or(x."Attended") THEN 'Attended' ELSE 'Enrolled' END, x.cert, x.onaid, x.mh,
+           CASE WHEN x.mh THEN 'Mental Health Care' ELSE '' END, coalesce(x.factor, 1), sum(x."Hours"),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '1 month'),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '2 month'), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '3 month'),
+           count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '4 month'), count(*) FILTER (WHERE date_trunc('month', x.d) = t.m + interval '5 month'),
+           count(*) * coalesce(x.factor, 1) * coalesce(p."ReimbursementRate", 0),
+           (SELECT a."AgencyName" FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1),
+           x."ProviderID", pr."ProviderName", 'Provider',
+           CASE WHEN byclass = 1 THEN x."ClassroomID" ELSE x."ProgramID" END, CASE WHEN byclass = 1 THEN cl."ClassName" ELSE p."ProgramName" END,
+           CASE WHEN byclass = 1 THEN 'Classroom' ELSE 'Program' END, 0, coalesce(x.agname, ''), 'Age Group',
+           div::text, s::date::text, e::date::text, aoc::text, pg::text, prog::text, prov::text, cls::text, child::text, certified::text,
+           sortby::text, byclass::text, tanf::text, ts::date::text, te::date::text
+    FROM "rptcFENVARIODays"(s, e, div, aoc, pg, prog, prov, cls) x
+    CROSS JOIN (SELECT make_date(extract(year FROM s)::int, CASE WHEN extract(month FROM s) < 7 THEN 1 ELSE 7 END, 1)::timestamp m) t
+    JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
+    WHERE x.cur AND (NOT coalesce(attendance, false) OR x."Attended") AND (coalesce(child, 0) = 0 OR x."ChildID" = child)
+      AND (coalesce(certified, 2) = 2 OR x.cert = (certified = 1)) AND (coalesce(tanf, 2) = 2 OR x.onaid = (tanf = 1))
+    GROUP BY x."ProviderID", pr."ProviderName", x."ProgramID", x."ClassroomID", c."ChildID", x.agname, x.agcode, x.needcode, x.care, x.cert, x.onaid,
+             x.mh, x.factor, p."ReimbursementRate", cl."ClassName", p."ProgramName"
+    ORDER BY pr."ProviderName", 28, CASE WHEN sortby = 1 THEN c."FirstName" ELSE c."LastName" END, 5, x.care
+$$;
+
+-- The fiscal reports as called: the 8501 (and its DORTANOR variant) with DataSource as a bit, the 9500 by center and
+-- its DORTANOR variant (DataSource as a number); the county (_SanMateo) procedures run the same rows, the layout
+-- differs. Each reads the accounting entered for its fiscal year, division and program group. The detail listings as
+-- called: the Enrollment procedures count the days scheduled, the Attendance ones the days attended. (The row types'
+-- DROP ... CASCADE above drops these before they are made again.)
+DO $$
+DECLARE
+    r record;
+    p8501 text := '"criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0, '
+        || '"criAgencyOwnedCenter" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, '
+        || '"criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0';
+    p9500 text := '"criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, '
+        || '"criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, '
+        || '"criClassroomID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 1, "criLatchkey" integer DEFAULT 0';
+    args text := '"criStartDate", "criStopDate", "criDivisionID", "criAgencyOwnedCenter", "criProgramGroupID", "criProgramID", "criProviderID", "criClassroomID"';
+    det text := '"criChildID" integer DEFAULT 0, "criCertified" integer DEFAULT 2, "criSortChildBy" integer DEFAULT 0, "criGroupByClassroom" integer DEFAULT 0, '
+        || '"criGroupAsMainReport" boolean DEFAULT false, "criTANF" integer DEFAULT 2, "criTANFStartDate" timestamp DEFAULT NULL, "criTANFStopDate" timestamp DEFAULT NULL';
+BEGIN
+    FOR r IN SELECT * FROM (VALUES ('srptFENVARIO8501', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501_Accounting', '"criOption"'),
+            ('srptFENVARIO8501_SanMateo', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501_Accounting', '"criOption"'),
+            ('srptFENVARIO8501DORTANOR', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501DORTANOR_Accounting', '"criOption"'),
+            ('srptFENVARIO8501DORTANOR_SanMateo', p8501 || ', "criOption" boolean DEFAULT false, "criLockData" boolean DEFAULT false', 'tblFENVARIO8501DORTANOR_Accounting', '"criOption"'),
+            ('srptFENVARIO9500_Center', p9500 || ', "criOption" boolean DEFAULT false', 'tblFENVARIO9500_Accounting', '"criOption"'),
+            ('srptFENVARIO9500DORTANOR', p9500 || ', "criOption" integer DEFAULT 0', 'tblFENVARIO9500DORTANOR_Accounting', '"criOption" <> 0'),
+            ('srptFENVARIO9500DORTANOR_SanMateo', p9500 || ', "criOption" integer DEFAULT 0', 'tblFENVARIO9500DORTANOR_Accounting', '"criOption" <> 0')) v(n, params, tbl, att) LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I(%s) RETURNS SETOF "rptcFENVARIOFiscalRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFENVARIOFiscal"(%s, coalesce(%s, false), (SELECT to_jsonb(a) FROM %I a WHERE a."FiscalYear" = "rptcFiscalStart"("criStartDate")
+                AND a."DivisionID" = "criDivisionID" AND a."ProgramGroupID" = coalesce("criProgramGroupID", 0))) $f$', r.n, r.params, args, r.att, r.tbl);
+    END LOOP;
+    FOR r IN SELECT * FROM (VALUES ('srptEnrollment_8501', p8501, 'false'), ('srptEnrollment_8501_SanMateo', p8501, 'false'),
+            ('srptEnrollment_8501DORTANOR', p8501, 'false'), ('srptEnrollment_8501DORTANOR_SanMateo', p8501, 'false'),
+            ('srptAttendance_8501', p8501, 'true'), ('srptAttendance_8501_SanMateo', p8501, 'true'), ('srptAttendance_8501DORTANOR', p8501, 'true'),
+            ('srptAttendance_8501DORTANOR_SanMateo', p8501, 'true'), ('srptEnrollment', p9500 || ', "criDataSource" boolean DEFAULT false', 'false'),
+            ('srptAttendance', p9500, 'true'), ('srptEnrollmentDORTANOR', p9500 || ', "criDataSource" integer DEFAULT 0', 'false'),
+            ('srptAttendanceDORTANOR', p9500, 'true')) v(n, params, att) LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I(%s, %s) RETURNS SETOF "rptcFENVARIODetailRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFENVARIODetail"(%s, "criChildID", "criCertified", "criSortChildBy", "criGroupByClassroom", %s, "criTANF",
+                "criTANFStartDate", "criTANFStopDate") $f$', r.n, r.params, det, args, r.att);
+    END LOOP;
+END
+$$;
+
+-- FENVARIO 9500-AP for a month (J168): the payments of the current (1) or archived (2) ledger by service month (by
+-- issue date with UseIssueDate) to families in Stage 2 or Stage 3 then (tblFamily's stage dates), in the month
+-- (Current) and earlier in its fiscal year (Prior): amounts and children paid; Stage 2 children transferred from
+-- Stage 1 (a Stage 1 date) or not; and the Stage 2 children whose Stage 2 stops in the report month and each of the
+-- eleven after it. Header: the first agency's name and county, the division's 9500 analyst.
+CREATE OR REPLACE FUNCTION "srptFENVARIO9500AP"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criDataSource" integer DEFAULT 1, "criUseIssueDate" boolean DEFAULT false)
+RETURNS TABLE ("ReportYear" integer, "ReportMonth" integer, "ReportDay" integer, "HQCounty" text, "ServiceCounty" text, "Agency" text,
+               "FENVARIOAnalyst" text, "Stage2ServicesStatePrior" numeric, "Stage2ServicesStateCurrent" numeric,
+               "Stage2ServicesFederalPrior" numeric, "Stage2ServicesFederalCurrent" numeric, "Stage2TransferFromStage1Prior" bigint,
+               "Stage2TransferFromStage1Current" bigint, "Stage2NonTransferFromStage1Prior" bigint, "Stage2NonTransferFromStage1Current" bigint,
+               "Stage2PaymentPrior" numeric, "Stage2PaymentCurrent" numeric, "Stage2PaymentChildrenPrior" bigint, "Stage2PaymentChildrenCurrent" bigint,
+               "InsufficientFundsCurrent" bigint, "EnrollIfFundsCurrent" bigint,
+               "Stage3ServicesStatePrior" numeric, "Stage3ServicesStateCurrent" numeric, "Stage3ServicesFederalPrior" numeric,
+               "Stage3ServicesFederalCurrent" numeric, "Stage3PaymentPrior" numeric, "Stage3PaymentCurrent" numeric,
+               "Stage3PaymentChildrenPrior" bigint, "Stage3PaymentChildrenCurrent" bigint, "Comments" text,
+               "Stage2ChildrenTimeOutReportMonth" bigint, "Stage2ChildrenTimeOutMonth2" bigint, "Stage2ChildrenTimeOutMonth3" bigint,
+               "Stage2ChildrenTimeOutMonth4" bigint, "Stage2ChildrenTimeOutMonth5" bigint, "Stage2ChildrenTimeOutMonth6" bigint,
+               "Stage2ChildrenTimeOutMonth7" bigint, "Stage2ChildrenTimeOutMonth8" bigint, "Stage2ChildrenTimeOutMonth9" bigint,
+               "Stage2ChildrenTimeOutMonth10" bigint, "Stage2ChildrenTimeOutMonth11" bigint, "Stage2ChildrenTimeOutMonth12" bigint)
+LANGUAGE sql STABLE AS $$
+    WITH l AS (
+        SELECT x."ChildID", x."Total", x.d >= "criStartDate" cur,
+               f."Stage2Date" <= x."StartDate" AND coalesce(f."Stage2Stop", 'infinity') >= x."StartDate" s2,
+               f."Stage3Date" <= x."StartDate" AND coalesce(f."Stage3Stop", 'infinity') >= x."StartDate" s3, f."Stage1Date" IS NOT NULL t1
+        FROM (SELECT a."ChildID", a."FamilyID", a."Total", a."StartDate", a."Void", CASE WHEN "criUseIssueDate" THEN a."IssueDate" ELSE a."StartDate" END d
+              FROM "tblAPLedger" a WHERE coalesce("criDataSource", 1) <> 2
+              UNION ALL
+              SELECT a."ChildID", a."FamilyID", a."Total", a."StartDate", a."Void", CASE WHEN "criUseIssueDate" THEN a."IssueDate" ELSE a."StartDate" END
+              FROM "tarcAPLedger" a WHERE coalesce("criDataSource", 1) = 2) x
+        JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+        WHERE NOT coalesce(x."Void", false) AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+          AND x.d >= "rptcFiscalStart"("criStartDate") AND x.d < "criStopDate"::date + 1),
+    t AS (SELECT date_trunc('month', f."Stage2Stop") m, count(DISTINCT c."ChildID") n FROM "tblFamily" f JOIN "tblChild" c ON c."FamilyID" = f."FamilyID"
+          WHERE f."Stage2Stop" >= date_trunc('month', "criStartDate") AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") GROUP BY 1)
+    SELECT extract(year FROM "criStartDate")::int, extract(month FROM "criStartDate")::int, extract(day FROM "criStopDate")::int,
+           a."County", a."County", a."AgencyName",
+           (SELECT h."FENVARIOAnalyst" FROM "tblFENVARIO9500Center_Header" h WHERE h."DivisionID" = "criDivisionID" ORDER BY h."ProgramGroupID" LIMIT 1),
+           coalesce(sum("Total") FILTER (WHERE s2 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s2 AND cur), 0), 0::numeric, 0::numeric,
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND t1 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND t1 AND cur),
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT t1 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT t1 AND cur),
+           coalesce(sum("Total") FILTER (WHERE s2 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s2 AND cur), 0),
+           count(DISTINCT "ChildID") FILTER (WHERE s2 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s2 AND cur), 0::bigint, 0::bigint,
+           coalesce(sum("Total") FILTER (WHERE s3 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s3 AND cur), 0), 0::numeric, 0::numeric,
+           coalesce(sum("Total") FILTER (WHERE s3 AND NOT cur), 0), coalesce(sum("Total") FILTER (WHERE s3 AND cur), 0),
+           count(DISTINCT "ChildID") FILTER (WHERE s3 AND NOT cur), count(DISTINCT "ChildID") FILTER (WHERE s3 AND cur), ''::text,
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate")),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '1 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '2 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '3 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '4 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '5 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '6 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '7 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '8 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '9 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '10 month'),
+           (SELECT coalesce(sum(n), 0)::bigint FROM t WHERE m = date_trunc('month', "criStartDate") + interval '11 month')
+    FROM l RIGHT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    GROUP BY a."County", a."AgencyName"
+$$;
+
+-- The agencies' family fee statement layouts (J156, chosen by the option FamilyFeeStatement): each runs the standard
+-- statement's lines with what its layout binds besides (the line's program, provider and child; the family's
+-- children, payments, adjustments and totals; the agency's addresses for the letterhead, footer and remittance
+-- slip; the family's specialist and payment plan). One row type serves them all; db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcFamilyFeeStatementRow" CASCADE;
+CREATE TYPE "rptcFamilyFeeStatementRow" AS ("AgencyName" text, "AgencyAddress" text, "AgencyCityStZip" text, "AgencyPhone" text, "StatementStart"
+    timestamp, "InvoiceID" integer, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric, "Balance" numeric, "FamilyID"
+    integer, "PaymentPlanDate" timestamp, "ProgramName" text, "CurrentCharges" numeric, "PriorCharges" numeric, "FamilyName" text, "FamilyAddress"
+    text, "Payments" numeric, "Adjustments" numeric, "Division" text, "SpecialistName" text, "PaymentPlanText" text, "StatementStop" timestamp,
+    "FamilyCity" text, "FamilyState" text, "FamilyZip" text, "Total" numeric, "ProgramCode" text, "footer_AgencyName" text, "footer_AgencyAddress"
+    text, "footer_AgencyCity" text, "CreditBalance" numeric, "footer_AgencyState" text, "footer_AgencyZip" text, "TearOffComments" text,
+    "RemittanceInstructions" text, "RemarksSection" text, "PriorChargesAdjustments" numeric, "DetailType" integer, "PriorTotal" numeric,
+    "CurrentTotal" numeric, "StartDate" timestamp, "StopDate" timestamp, "InvoiceDate" timestamp, "ProviderName" text, "ProviderAddress" text,
+    "ProviderPhone" text, "TaxID" text, "ProviderID" integer, "AgencyWebsite" text, "AgencyCity" text, "AgencyState" text, "AgencyZip" text,
+    "ProvCity" text, "ProvState" text, "ProvZipCode" text, "ProgramID" integer, "ProviderAddress1" text, "ProviderCity" text, "ProviderState" text,
+    "ProviderZip" text, "AgencyCityStZipFormatted" text, "Comment" text, "PaymentsSum" numeric, "AdjustmentsSum" numeric, "SpecialistPhone" text,
+    "ProviderAddress2" text, "Spanish" boolean, "FamilyFeeContact" text, "Comments" text, "ACity" text, "AState" text, "AZipCode" text, "CostCenter"
+    text, "RemittanceName" text, "RemittanceAddress" text, "RemittanceCity" text, "RemittanceState" text, "RemittanceZip" text, "AccountCode" text,
+    "ChildNames" text, "TotalAmount" numeric, "TotalCurrentCharges" numeric, "TotalPriorCharges" numeric, "CALNEREL_AgencyName"
+    text, "CALNEREL_AgencyAddress" text, "CALNEREL_AgencyCityStZip" text, "CALNEREL_AgencyPhone" text, "GroupCounter" integer, "ProviderCityStZip"
+    text, "BillingChildID" integer, "AppealsContactPhone" text, "AgencyNameFooter" text, "AgencyAddressFooter" text, "AgencyCityStZipFooter" text,
+    "OverallTotal" numeric, "FeeTotal" numeric, "PaymentPlanTotal" numeric, "PrimarySpecialistName" text, "PrimarySpecialistEmail" text,
+    "PrimarySpecialistPhoneNumber" text, "PaymentPlan" numeric, "PaymentPlanHeader" text, "PaymentPlanRemainingBalance" numeric, "FeeDueDate" timestamp,
+    "PaymentPlanDueDate" timestamp, "FinalTotalDue" numeric, "FamilyFeeStatementChildrenString" text, "CALNEREL_AgencyCity" text,
+    "CALNEREL_AgencyState" text, "CALNEREL_AgencyZip" text, "Current" numeric, "FederalIDNumber" text);
+CREATE OR REPLACE FUNCTION "rptcFamilyFeeStatementRows"(fam integer, inv integer, src integer, baltype integer, agency integer, tt integer,
+    term integer, prog integer, spec integer, void integer, prov integer, limitprog boolean, ref text, div integer, s timestamp, e timestamp, paperless integer)
+RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
+    WITH x AS (SELECT x.*, sum(x."Charges" - x."Credit") OVER (PARTITION BY x."FamilyID") + max(x."PriorCharges") OVER (PARTITION BY x."FamilyID") due,
+                      sum(x."CurrentCharges") OVER (PARTITION BY x."FamilyID") cursum, sum(x."Credit") OVER (PARTITION BY x."FamilyID") paysum
+               FROM "srptFamilyFeeStatement"(fam, inv, src, baltype, agency, tt, term, prog, spec, void, prov, limitprog, ref, div, s, e, paperless) x)
+    SELECT (jsonb_populate_record(NULL::"rptcFamilyFeeStatementRow", to_jsonb(x) || jsonb_build_object(
+               'ProgramName', p."ProgramName", 'ProgramCode', p."ProgramCode", 'CostCenter', p."CostCenter", 'AccountCode', p."GLNumber",
+               'Division', d."Division", 'Spanish', coalesce(f."Spanish", false), 'Payments', x."Credit", 'Adjustments', 0, 'PaymentsSum', x.paysum,
+               'AdjustmentsSum', 0, 'Total', x."Charges" - x."Credit", 'Current', x."CurrentCharges", 'DetailType', 1, 'GroupCounter', 1,
+               'PriorTotal', x."PriorCharges", 'PriorChargesAdjustments', x."PriorCharges", 'CurrentTotal', x.cursum, 'TotalCurrentCharges', x.cursum,
+               'TotalPriorCharges', max(x."PriorCharges") OVER (PARTITION BY x."FamilyID"), 'TotalAmount', x.due, 'FinalTotalDue', x.due,
+               'OverallTotal', x.due, 'FeeTotal', x.due, 'CreditBalance', CASE WHEN x.due < 0 THEN -x.due ELSE 0 END,
+               'StartDate', s, 'StopDate', e, 'FeeDueDate', e, 'BillingChildID', x."ChildID",
+               'ChildNames', kids.n, 'FamilyFeeStatementChildrenString', kids.n,
+               'ProviderName', pr."ProviderName", 'ProviderAddress', pr."Address1", 'ProviderAddress1', pr."Address1", 'ProviderAddress2', pr."Address2",
+               'ProviderCity', pr."City", 'ProviderState', pr."State", 'ProviderZip', pr."ZipCode", 'ProvCity', pr."City", 'ProvState', pr."State",
+               'ProvZipCode', pr."ZipCode", 'ProviderCityStZip', pr."City" || ', ' || pr."State" || ' ' || pr."ZipCode", 'ProviderPhone', pr."Phone",
+               'TaxID', pr."TaxID") || jsonb_build_object('AgencyCity', a."City", 'AgencyState', a."State", 'AgencyZip', a."ZipCode", 'AgencyWebsite', a."Website",
+               'AgencyCityStZipFormatted', x."AgencyCityStZip", 'FederalIDNumber', a."FederalIDNumber", 'AppealsContactPhone', a."AppealsContactPhone",
+               'FamilyFeeContact', a."Contact", 'footer_AgencyName', a."AgencyName", 'footer_AgencyAddress', a."Address1", 'footer_AgencyCity', a."City",
+               'footer_AgencyState', a."State", 'footer_AgencyZip', a."ZipCode", 'AgencyNameFooter', a."AgencyName", 'AgencyAddressFooter', a."Address1",
+               'AgencyCityStZipFooter', x."AgencyCityStZip", 'CALNEREL_AgencyName', a."AgencyName", 'CALNEREL_AgencyAddress', a."Address1",
+               'CALNEREL_AgencyCityStZip', x."AgencyCityStZip", 'CALNEREL_AgencyCity', a."City", 'CALNEREL_AgencyState', a."State",
+               'CALNEREL_AgencyZip', a."ZipCode", 'CALNEREL_AgencyPhone', a."Phone", 'RemittanceName', a."AgencyName", 'RemittanceAddress', a."Address1",
+               'RemittanceCity', a."City", 'RemittanceState', a."State", 'RemittanceZip', a."ZipCode", 'TearOffComments', '', 'RemittanceInstructions', '',
+               'RemarksSection', '', 'Comments', '', 'Comment', '', 'SpecialistPhone', sp."Phone", 'PrimarySpecialistName', x."SpecialistName",
+               'PrimarySpecialistEmail', sp."Email", 'PrimarySpecialistPhoneNumber', sp."Phone",
+               'PaymentPlan', coalesce(pp."TotalAmount", 0), 'PaymentPlanHeader', pp."Description",
+               'PaymentPlanTotal', pp."TotalAmount", 'PaymentPlanRemainingBalance', pp."TotalAmount", 'PaymentPlanDueDate', pp."EffectiveDate"))).*
+    FROM x
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID"
+    LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
+    LEFT JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
+    LEFT JOIN "tblAgency" a ON a."AgencyID" = coalesce(nullif(agency, 0), (SELECT min(y."AgencyID") FROM "tblAgency" y))
+    LEFT JOIN LATERAL (SELECT string_agg(c."FirstName" || ' ' || c."LastName", ', ' ORDER BY c."BirthDate") n FROM "tblChild" c WHERE c."FamilyID" = f."FamilyID") kids ON true
+    LEFT JOIN LATERAL (SELECT sp.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
+                       WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
+    LEFT JOIN LATERAL (SELECT q.* FROM "tblFamilyPaymentPlanQueue" q WHERE q."FamilyID" = f."FamilyID" AND NOT coalesce(q."Void", false)
+                       ORDER BY q."EffectiveDate" DESC LIMIT 1) pp ON true
+$$;
+
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptFamilyFeeStatement_Beanstalk', 'srptFamilyFeeStatement_CFCS', 'srptFamilyFeeStatement_DorreRix',
+        'srptFamilyFeeStatement_DradeRen', 'srptFamilyFeeStatement_FENRONOR', 'srptFamilyFeeStatement_GARLAVIO', 'srptFamilyFeeStatement_GARNEVIA',
+        'srptFamilyFeeStatement_LordavelCounty', 'srptFamilyFeeStatement_MimeNo', 'srptFamilyFeeStatement_OBTETRA', 'srptFamilyFeeStatement_Placer',
+        'srptFamilyFeeStatement_RCSD', 'srptFamilyFeeStatement_RenroRio', 'srptFamilyFeeStatement_SELVITOR', 'srptFamilyFeeStatement_SelvaVex',
+        'srptFamilyFeeStatement_TALREVAN', 'srptFamilyFeeStatement_TaldaNix', 'srptFamilyFeeStatement_ValnoTia_RenroRio',
+        'srptFamilyFeeStatement_VelvoraCounty', 'srptFamilyFeeStatement_ZenvoTra'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
+            "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL, "criTransactionTypeID" integer DEFAULT 0,
+            "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL, "criVoid" integer DEFAULT 0,
+            "criProviderID" integer DEFAULT NULL, "criLimitToProgram" boolean DEFAULT false, "criReferenceNum" text DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
+            "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaperless" integer DEFAULT 2%s)
+            RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $f$
+            SELECT * FROM "rptcFamilyFeeStatementRows"("criFamilyID", "criInvoiceID", "criDataSource", "criBalanceType", "criAgencyID", "criTransactionTypeID",
+                "criFamilyTerminatedStatus", "criProgramID", "criSpecialistID", "criVoid", "criProviderID", "criLimitToProgram", "criReferenceNum",
+                "criDivisionID", "criStartDate", "criStopDate", "criPaperless") $f$',
+            n, CASE n WHEN 'srptFamilyFeeStatement_ZenvoTra' THEN ', "criPreviousStatementDate" timestamp DEFAULT NULL'
+                      WHEN 'srptFamilyFeeStatement_GARLAVIO' THEN ', "criLimitFamFeeTransactions" boolean DEFAULT false, "criLimitStartDate" timestamp DEFAULT NULL, '
+                                                                 || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END);
+    END LOOP;
+END
+$$;
+
+
+-- The receipt in the FENRONOR layout (J152, option FamilyFeeReceiptFormat 2): the standard receipt's rows with the
+-- provider the payment was for (the entered receipt's, else the posted ledger line's) and its tax ID.
+CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt_FENRONOR"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
+    "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
+    "criReferenceNo" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS TABLE ("TransactionDate" timestamp, "CashReceiptID" integer, "AppliedAmount" numeric, "FamilyAddress" text, "AgencyName" text,
+    "AgencyAddress" text, "AgencyPhone" text, "FamilyID" integer, "ReferenceNo" text, "TransactionAmount" numeric, "UserName" text,
+    "InvoiceInfo" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FamilyCity" text, "FamilyState" text, "FamilyZip" text,
+    "AgencyCity" text, "AgencyState" text, "AgencyZip" text, "ProviderID" integer, "TaxID" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r.*, pv."ProviderID", pv."TaxID"
+    FROM "srptFamilyFeePaymentReceipt"("criFamilyID", "criReceiptID", "criDivisionID", "criTransactionStartDate", "criTransactionStopDate",
+                                       "criReferenceNo", "criUserID") r
+    LEFT JOIN "tblCashReceiptResult" cr ON cr."CashReceiptID" = r."CashReceiptID" AND cr."FamilyID" = r."FamilyID"
+    LEFT JOIN "tblARLedger" l ON cr."CashReceiptID" IS NULL AND l."LedgerID" = r."CashReceiptID"
+    LEFT JOIN "tblProvider" pv ON pv."ProviderID" = coalesce(cr."ProviderID", l."ProviderID")
+$$;
+
+-- The other notice of action layouts (J160; the notice's type and the options FamilyNOAFormatZENROVEX /
+-- FamilyNOAFormatDALLAFEN pick one): one row of the notice with its family (and family's columns), the notice's
+-- and the family's specialists, the agency's addresses (letterhead, hearings, legal aid), its children, the fields
+-- of the default layout and letter, and the form's own fields kept in its table (tlnkFamilyNOA_<form>, e.g.
+-- srptFamilyNOA_ST110 reads tlnkFamilyNOA_DALLAFEN_Default_ST110). db.sh drops the functions first.
+DROP TYPE IF EXISTS "rptcFamilyNOARow" CASCADE;
+CREATE TYPE "rptcFamilyNOARow" AS ("CertStartDate" timestamp, "EffectiveDate" timestamp, "OtherDistributionDesc" text, "TrackingNumber" text,
+    "GiveDate" timestamp, "FamilyName" text, "SecondaryName" text, "StreetAddress" text, "CityState" text, "ZipCode" text, "PrimaryHomePhone" text,
+    "AppealDate1" timestamp, "AppealDate2" timestamp, "InitialApproval" boolean, "Denied" boolean, "Change" boolean, "Terminated" boolean,
+    "DelinquentFee" boolean, "Given" boolean, "Mailed" boolean, "OtherDistribution" boolean, "HoursText" text, "FamilyID" integer, "PartTimeFee"
+    numeric, "FullTimeFee" numeric, "FeeRateTypeSpanish" text, "EligibleCPS" boolean, "EligibleCurrentAid" boolean, "EligibleRisk" boolean,
+    "EligibleIncome" boolean, "EligibleHomeless" boolean, "NeedCPS" boolean, "NeedRisk" boolean, "NeedHousing" boolean, "NeedTraining" boolean,
+    "NeedEmployment" boolean, "NeedIncapacitated" boolean, "NOAText" text, "AgencyName" text, "Specialist" text, "AgencyStreetAddress" text,
+    "AgencyCityState" text, "SpecialistPhone" text, "SpecialistExtension" text, "CertifiedMail" boolean, "FamilyFeeType" text, "FeeRateType" text,
+    "City" text, "ProgramType" text, "NOADate" timestamp, "AgencyCityStateZip" text, "SpecialistName" text, "AgencyPhone" text, "AgencyExtension"
+    text, "Determination" boolean, "Recertification" boolean, "RecertDate" timestamp, "ReviewDate" timestamp, "NeedEffectiveDate" timestamp,
+    "EligibilityEffectiveDate" timestamp, "Title5" boolean, "Title22" boolean, "EducationCode" boolean, "BoardPolicy" boolean, "FundingTerms" boolean,
+    "OtherJustification" boolean, "AppealsContact" text, "AppealsContactExtension" text, "OtherText" text, "OtherEffectiveDate" timestamp,
+    "HoursEffectiveDate" timestamp, "OtherChildCareReceipts" boolean, "FamFeesEffectiveDate" timestamp, "State" text, "ActionJustification" text,
+    "HearingAgencyStreetAddress" text, "AppealsContactInfo" text, "HearingAgencyStreetAddress_ZALDEMEX" text, "AppealsContactPhone_ZALDEMEX" text,
+    "StateDepartment_ZALDEMEX" text, "StateDepartmentDivision_ZALDEMEX" text, "AppealsFax_ZALDEMEX" text, "AppealsEmail_ZALDEMEX" text, "Image" text,
+    "HearingAgencyCityState" text, "HearingAgencyZip" text, "AppealsContactPhone" text, "HearingAgencyCityState_ZALDEMEX" text,
+    "HearingAgencyZip_ZALDEMEX" text, "AppealsContact_ZALDEMEX" text, "FamilyNOAID" integer, "HearingAgencyName" text, "HourlyFee" numeric,
+    "ProviderName" text, "AppealDate" timestamp, "TerminationDate" timestamp, "ChildName1" text, "DOB1" timestamp, "ChildName5" text, "DOB5"
+    timestamp, "ChildName2" text, "DOB2" timestamp, "ChildName6" text, "DOB6" timestamp, "ChildName3" text, "DOB3" timestamp, "ChildName7" text,
+    "DOB7" timestamp, "ChildName4" text, "DOB4" timestamp, "ChildName8" text, "DOB8" timestamp, "Programs" text,
+    "NotEligibleEligibilityDocumentsNotProvided" boolean, "NotEligibleNeedStatusDocumentsNotProvided" boolean, "NotEligibleNotDocumentsProvided"
+    boolean, "NotEligibleFailedComplyingContractorDelinquentFee" boolean, "NotEligibleFailedReportingFamilyCircumstances" boolean,
+    "NotEligibleEligibilityNeedStatusNotVerified" boolean, "NotEligibleFailedComplyingContractorWrittenPolicies" boolean, "NotEligibleAge" boolean,
+    "NotEligibleFailedComplyingRecertificationRequirements" boolean, "NotEligibleOther" boolean, "AppealsFax" text, "AppealsEmail" text,
+    "HearingAgencyCityStateZip_ZALDEMEX" text, "AgencyZip" text, "AgencyFeesPolicySpanish" text, "PreviousNeedStatus" text,
+    "RecertificationEffectiveDate" timestamp, "CurrentNeedStatus" text, "PreviousEligibility" text, "CurrentEligibility" text, "CurrentFamilySize"
+    integer, "CurrentFamilyIncome" numeric, "PreviousFamilySize" integer, "PreviousFamilyIncome" numeric, "PreviousRate" text, "CurrentRate" text,
+    "FamilyFeeEffectiveDate" timestamp, "ScheduleChanged" boolean, "ScheduleNotChanged" boolean, "NeedStatusChanged" boolean, "EligibilityChanged"
+    boolean, "FamilySizeChanged" boolean, "FamilyIncomeChanged" boolean, "FamilyFeeRateChanged" boolean, "AgencyFeesPolicy" text, "ApplicationDate"
+    timestamp, "FamilyFeeRate" text, "DelinqFeesPolicySpanish" text, "DelinquencyNotice" integer, "TotalAmountUnpaid" numeric, "DelinquencyPeriod"
+    text, "DelinqFeesPolicy" text, "ChangeEffectiveDate" timestamp, "LimitedServiceStartDate" timestamp, "LimitedServiceStopDate" timestamp,
+    "ScheduleEffectiveDate" timestamp, "ChildScheduleAttached" boolean, "ApprovedLimitedTermServices" boolean, "Other" boolean, "EligibleOther"
+    boolean, "NeedOther" boolean, "FamilyFee" text, "CaliforniaStatePreschoolDate" timestamp, "AlternativePaymentDate" timestamp, "CalWORKsStage3Date"
+    timestamp, "GeneralChildCareDate" timestamp, "CalWORKsStage2Date" timestamp, "OtherApproval" integer, "FamilySize" text, "FamilyIncome" numeric,
+    "FirstFamilyPayment" numeric, "CaliforniaStatePreschool" boolean, "AlternativePayment" boolean, "CalWORKsStage3" boolean, "GeneralChildCare"
+    boolean, "CalWORKsStage2" boolean, "LogoFile" text, "FamilyNameCaseNumber" text, "BodyText1" text, "BodyText3" text, "Phone" text, "CaseNumber"
+    text, "DueDate" timestamp, "LicContact1" text, "LicContact2" text, "Title" text, "CounterID" integer, "PhoneNumber" text, "ContactName" text,
+    "VacancyDate" timestamp, "Primaryfirstname" text, "PrimaryMiddlename" text, "PrimaryLastname" text, "PID" text, "Address1" text, "Address2" text,
+    "FirstName" text, "LastName" text, "HearingAddress1" text, "HearingAddress2" text, "LocalLegalAidAddress1" text, "LocalLegalAidAddress2" text,
+    "GroupCounter" text, "StartDate" timestamp, "EndDate" timestamp, "RateOld" text, "RateTypeOld" text, "PaymentMethodOld" text, "PaymentMethodNew"
+    text, "RateNew" text, "RateTypeNew" text, "OtherDescription" text, "StopDate" timestamp, "ProviderNameNew" text, "X1" text, "Rate1" numeric,
+    "ProviderName1" text, "ProviderStreetAddress1" text, "ProviderCityState1" text, "ProviderZipCode1" text, "RateType1" text, "ProviderTypeCode1"
+    text, "X2" text, "Days1" text, "Weeks1" text, "Months1" text, "LicensedCenter2" text, "LicenseExempt2" text, "LicensedFamilyChildCare2" text,
+    "Hours3" numeric, "Days3" text, "Weeks3" text, "Months3" text, "LicensedCenter3" text, "LicenseExempt3" text, "LicensedFamilyChildCare3" text,
+    "ChangePaymentAmount" boolean, "ChangeCalWORKsPaymentMethod" boolean, "ChangeProvider" boolean, "ChangeRequested" boolean, "ChangedPaymentLimits"
+    boolean, "HoursChanged" boolean, "RateChanged" boolean, "ProviderChanged" boolean, "AgeChanged" boolean, "Rate2" numeric, "ProviderName2" text,
+    "ProviderStreetAddress2" text, "ProviderCityState2" text, "ProviderZipCode2" text, "RateType2" text, "ProviderTypeCode2" text, "X3" text, "Rate3"
+    numeric, "ProviderName3" text, "ProviderStreetAddress3" text, "ProviderCityState3" text, "ProviderZipCode3" text, "RateType3" text,
+    "ProviderTypeCode3" text, "NOAText2" text, "Months2" text, "Weeks2" text, "Days2" text, "Hours2" numeric, "LicenseExempt1" text, "LicensedCenter1"
+    text, "LicensedFamilyChildCare1" text, "Hours1" numeric, "LocalLegalAidCity" text, "LocalLegalAidState" text, "LocalLegalAidZipCode" text,
+    "HearingCity" text, "HearingState" text, "HearingZipCode" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text, "CaseName" text,
+    "GainCoordinatorName" text, "CheckStubPayPeriod" text, "SchoolChildren" text, "Notice" text, "ParticipantOtherDocuments" text,
+    "ApplicationAcknowledgement" boolean, "ExtensionReauthorizationChange" boolean, "MissingDocsCasePending" boolean, "ParticipantCalWORKs" boolean,
+    "FamilySizeIncome" boolean, "CheckStub" boolean, "EmploymentVerification" boolean, "SchoolTrackCalendar" boolean, "WTWVerification" boolean,
+    "TrainingVerification" boolean, "SelfEmploymentIncome" boolean, "ParticipantOther" boolean, "InHomeCare" boolean, "NoProviderSpecialistExtension"
+    text, "SpecialistExtension2" text, "SpecialistTitle2" text, "NoProviderSpecialistName" text, "SpecialistName2" text, "ProviderOtherDocuments"
+    text, "NoProvider" boolean, "SelectedProvider" boolean, "ProviderCalWORKs" boolean, "ProviderRateSheet" boolean, "CareLicense" boolean,
+    "ProofOfAge" boolean, "SocialSecurityCard" boolean, "W9Form" boolean, "HealthSafetyCert" boolean, "Exempt" boolean, "ProviderOther" boolean,
+    "TrustlineRegistry" boolean, "GainCoordinatorPhoneNo" text, "NoProviderSpecialistPhone" text, "SpecialistPhone2" text, "AgencyPhoneNumber" text,
+    "SpecialistTitle" text, "EffectiveDateDisplay" text, "ForwardedDate" timestamp, "ForwardedAgency" text, "OverAgeLimitChildName" text,
+    "OverAgeLimitChildAge" numeric, "NoInformationDescription" text, "County" text, "WelfareToWorkSanctioned" boolean, "WelfareToWorkNonCompliance"
+    boolean, "CalWORKsEnded" boolean, "NoInformation" boolean, "Moved" boolean, "StopPayment" boolean, "OverAgeLimit" boolean, "RequestAnotherAgency"
+    boolean, "NOAText3" text, "TrustlineProvider" text, "ChildCareHours1" numeric, "ChildCareHours2" numeric, "ChildCareHours3" numeric,
+    "OtherRateDescription1" text, "OtherRateDescription2" text, "OtherRateDescription3" text, "ActiveChildren" boolean, "TrustlineRegistered" boolean,
+    "LessThan30Days" boolean, "Children" boolean, "WelfareToWorkNotApproved" boolean, "NoCooperationCalWORKs" boolean, "NoSpecialNeeds" boolean,
+    "ProviderIneligible" boolean, "TrustlineDenied" boolean, "ProviderUncertified" boolean, "UnableToLocateChildCare" boolean,
+    "TrustlineDeniedProviderName" text, "UnableToLocateChildCareChildName" text, "HearingCityStateZipCode" text, "LocalLegalAidCityStateZipCode" text,
+    "NoSpecialNeedsChildName" text, "CityStateZip" text, "ChildCareAuthorizationDescription" text, "ChildrenDisqualifiedName" text,
+    "ChildrenDisqualifiedNameDescription" text, "LicenseExemptProvider" text, "LicenseExempt" boolean, "ChildCareProvider" boolean,
+    "ChildrenDisqualified" boolean, "ChildCareAuthorization" boolean, "DaysHoursChange" boolean, "DaysHoursChangeDescription" text, "RateTypeOld2"
+    text, "RateNew2" text, "RateTypeNew2" text, "RateOld2" text, "Comments" text, "RateOld1" text, "RateTypeOld1" text, "RateNew1" text,
+    "RateTypeNew1" text, "EligibleSubsidized" boolean, "MoreInformation" boolean, "MoreInformationReason" text, "NOAHeader" text, "SpecialistNumber"
+    text, "NOAFooter" text, "ChangeReimbursementMethod" boolean, "CalWORKsMethod" boolean, "CalLearnMethod" boolean, "ReimbursementMethod" text,
+    "ReimbursementMethodNew" text, "ChangeReimbursementMethodReason" text, "CalWORKsProvider" boolean, "CalLearnProvider" boolean, "ChildName" text,
+    "FamCity" text, "FamState" text, "FamilySpecialistName" text, "FamilySpecialistPhone" text, "NOASpecialistName" text, "NOASpecialistPhone" text,
+    "FamilySpecialistExtension" text, "RequestRefferedDescription" text, "RequestHandlerName" text, "AgreementRecievedFrom" text,
+    "RequestRefferedContactName" text, "RequestRefferedPhoneNumber" text, "AdditionInformationFrom" text, "AdditionInformationDescription" text,
+    "EnclosedCalWORKsAgreement" boolean, "RequestReffered" boolean, "RequestAdditionInformation" boolean, "NOASpecialistTitle" text,
+    "NOASpecialistExtension" text, "ReferralAgencyTelephone" text, "ReferralAgencyAddress" text, "ReferralAgencyName" text, "TrustlineDeniedProvider"
+    text, "AuthorizationExpiring12MonthEffectiveDate" timestamp, "ProgramTransferEffectiveDate" timestamp, "NotInWelfareToWorkProgram" boolean,
+    "CalWORKsRequirementNotMet" boolean, "RequestedStopReimbursement" boolean, "NotEligibileForChildCare" boolean, "ProviderCalWORKsAssistance"
+    boolean, "TrustLineDenied" boolean, "IncomeExceed" boolean, "PostAidIneligibility" boolean, "PostAidIneligibilityReason" text,
+    "IncomeExceedAmount" text, "NotEligibileForChildCareDescription" text, "ExceedCalWORKsCashAidLimit" boolean, "AuthorizationExpiring12Month"
+    boolean, "ProgramTransfer" boolean, "AuthorizationExpiring6Month" boolean, "MissingDoc" boolean, "HearingAgencyCityStateZip" text,
+    "LocalAgencyCityStateZip" text, "ProviderName4" text, "Approved" boolean, "TrustlineApprovedProvider" boolean, "ChildCareHours4" numeric, "Rate4"
+    numeric, "CityFam" text, "StateFam" text, "TrustLineDeniedProvider" text, "NotWTWApprovedParent" boolean, "ChildSpecialNeedProofRequestDate"
+    timestamp, "NoChildSpecialNeedProof" boolean, "ProviderAsParentGuardian" boolean, "IneligibleForPostAidChildCare" boolean,
+    "OverCountyReimbursement" boolean, "NoParticipationInWelfarToWorkActivity" boolean, "NoHeathAndSaftyForm" boolean,
+    "IneligibleForPostAidChildCareReason" text, "NotApprovedCalWORKsProgram" boolean, "HourRate1" numeric, "DayRate1" numeric, "WeekRate1" numeric,
+    "MonthRate1" numeric, "HourRate2" numeric, "DayRate2" numeric, "WeekRate2" numeric, "MonthRate2" numeric, "HourRate3" numeric, "DayRate3" numeric,
+    "WeekRate3" numeric, "MonthRate3" numeric, "GroupID" integer, "RequiredDocument" text, "Spanish" boolean, "ProviderList" text, "Extension" text,
+    "ChildList" text, "Email" text, "CaseNumberPID" text, "AgencyFaxNumber" text, "PrimaryFirstName" text, "PrimaryLastName" text, "AgencyAddress1"
+    text, "AgencyAddress2" text, "DistributionNoticeGiven" text, "DistributionNoticeMailed" text, "BirthDate" timestamp, "FullTimeRate" numeric,
+    "RateType" text, "DayString" text, "X" text, "PartTimeRate" numeric, "FixedFee" numeric, "ProviderStreetAddress" text, "ProviderCity" text,
+    "ProviderZipCode" text, "AgencyAddress" text, "AgencyRepresentative" text, "ParticipantName" text, "Variable" text, "LicensedCenter" text,
+    "LicensedFamilyChildCare" text, "LastDayOfService" timestamp, "TypeOfChangeOtherDescription" text, "ChangeHours" numeric, "ChangeRate" numeric,
+    "ChangeOther" integer, "InitialApproval30Days" text, "DayRate" numeric, "DaysOfCare" text, "HoursOfCare" text, "FeesString" text, "HourRate" numeric,
+    "MonthRate" numeric, "WeekRate" numeric, "ProviderID" integer, "LicenseFamilyChildCare" text, "ProviderGroup" text, "ChangedOther" text,
+    "ProviderState" text, "HoursPaymentType" text, "GreetingHeader" text, "AgencyAdress" text, "SpecialistEmail" text, "CurrentDate" timestamp,
+    "FamilyPhoneNumber" text, "FormattedAppealsContact_ZALDEMEX" text, "Signature" text, "NeedHomlessness" boolean, "NeedDocumentation" boolean);
+CREATE OR REPLACE FUNCTION "rptcFamilyNOA"(proc text, noa integer) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE plpgsql STABLE AS $$
+DECLARE
+    j jsonb;
+    x jsonb;
+    t text;
+    k text := regexp_replace(regexp_replace(regexp_replace(proc, '^srpt(FamilyNOA_)?', ''), '_Spanish$', ''), '^DALLAFEN_Default_', '');
+BEGIN
+    SELECT to_jsonb(f) || to_jsonb(n) || coalesce(to_jsonb(l) - 'Image', '{}') || coalesce(to_jsonb(d), '{}') || jsonb_build_object(
+               'NOADate', n."NOADate", 'FamilyID', f."FamilyID", 'CaseNumber', f."CaseNumber", 'CaseNumberPID', concat_ws(' / ', f."CaseNumber", f."PID"),
+               'FamilyNameCaseNumber', concat_ws(' / ', d."FamilyName", f."CaseNumber"), 'ParticipantName', d."FamilyName",
+               'CityStateZip', d."CityState" || ' ' || coalesce(d."ZipCode", ''), 'FamCity', f."City", 'FamState', f."State", 'CityFam', f."City",
+               'StateFam', f."State", 'County', a."County", 'SpecialistName', d."Specialist", 'SpecialistPhone', ns."Phone",
+               'SpecialistExtension', ns."Extension", 'SpecialistTitle', ns."Title", 'SpecialistEmail', ns."Email", 'NOASpecialistName', d."Specialist",
+               'NOASpecialistPhone', ns."Phone", 'NOASpecialistExtension', ns."Extension", 'NOASpecialistTitle', ns."Title",
+               'FamilySpecialistName', fs."FirstName" || ' ' || fs."LastName", 'FamilySpecialistPhone', fs."Phone", 'FamilySpecialistExtension', fs."Extension",
+               'AgencyRepresentative', d."Specialist", 'AgencyAddress', concat_ws(' ', a."Address1", a."Address2"), 'AgencyStreetAddress', concat_ws(' ', a."Address1", a."Address2"),
+               'AgencyCityState', a."City" || ', ' || a."State", 'AgencyCityStateZip', a."City" || ', ' || a."State" || ' ' || coalesce(a."ZipCode", ''),
+               'AgencyZip', a."ZipCode", 'AgencyZipCode', a."ZipCode", 'AgencyCity', a."City", 'AgencyState', a."State", 'AgencyPhone', a."Phone",
+               'AgencyExtension', a."Extension", 'AgencyFaxNumber', a."FaxNumber", 'Extension', a."Extension", 'Email', a."EmailAddress",
+               'HearingAddress1', a."HearingAddress1", 'HearingAddress2', a."HearingAddress2", 'HearingCity', a."HearingCity", 'HearingState', a."HearingState",
+               'HearingZipCode', a."HearingZipCode", 'HearingAgencyCityStateZip', a."HearingCity" || ', ' || a."HearingState" || ' ' || coalesce(a."HearingZipCode", ''))
+           || jsonb_build_object('LocalLegalAidAddress1', a."LocalLegalAidAddress1", 'LocalLegalAidAddress2', a."LocalLegalAidAddress2",
+               'LocalLegalAidCity', a."LocalLegalAidCity", 'LocalLegalAidState', a."LocalLegalAidState", 'LocalLegalAidZipCode', a."LocalLegalAidZipCode",
+               'LocalAgencyCityStateZip', a."LocalLegalAidCity" || ', ' || a."LocalLegalAidState" || ' ' || coalesce(a."LocalLegalAidZipCode", ''),
+               'AppealsFax', a."AppealsFax", 'AppealsEmail', a."AppealsEmail", 'AgencyFeesPolicy', a."AgencyFeesPolicy", 'AgencyFeesPolicySpanish', a."AgencyFeesPolicySpanish",
+               'ChildName', k.names[1], 'ChildList', array_to_string(k.names, ', '), 'ProviderList', k.providers, 'Programs', k.programs, 'ProgramType', k.programs,
+               'ChildName1', k.names[1], 'ChildName2', k.names[2], 'ChildName3', k.names[3], 'ChildName4', k.names[4], 'ChildName5', k.names[5],
+               'ChildName6', k.names[6], 'ChildName7', k.names[7], 'ChildName8', k.names[8], 'DOB1', k.dobs[1], 'DOB2', k.dobs[2], 'DOB3', k.dobs[3],
+               'DOB4', k.dobs[4], 'DOB5', k.dobs[5], 'DOB6', k.dobs[6], 'DOB7', k.dobs[7], 'DOB8', k.dobs[8], 'GroupID', 1, 'GroupCounter', 1,
+               'StartDate', n."EffectiveDate", 'CertStartDate', f."CertStartDate", 'RecertDate', f."CertStopDate", 'TerminationDate', n."EffectiveDate",
+               'AppealDate', n."AppealDate", 'PID', f."PID")
+    INTO j
+    FROM "tlnkFamilyNOA" n
+    JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID"
+    LEFT JOIN "srptFamilyNOA_Default"(noa) d ON true
+    LEFT JOIN "srptFamilyLetter"(noa) l ON true
+    LEFT JOIN "tlkpSpecialist" ns ON ns."SpecialistID" = n."SpecialistID"
+    LEFT JOIN LATERAL (SELECT sp.* FROM "tlnkFamilySpecialist" x JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = x."SpecialistID"
+                       WHERE x."FamilyID" = f."FamilyID" ORDER BY x."PrimarySpecialist" DESC LIMIT 1) fs ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+    LEFT JOIN LATERAL (SELECT array_agg(c."FirstName" || ' ' || c."LastName" ORDER BY c."BirthDate") names, array_agg(c."BirthDate" ORDER BY c."BirthDate") dobs,
+                              (SELECT string_agg(DISTINCT p."ProviderName", ', ') FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+                               JOIN "tblChild" c2 ON c2."ChildID" = s."ChildID" WHERE c2."FamilyID" = f."FamilyID"
+                                 AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate") providers,
+                              (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM "tblSchedule" s JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
+                               JOIN "tblProgram" pr ON pr."ProgramID" = sd."ProgramID" JOIN "tblChild" c2 ON c2."ChildID" = s."ChildID"
+                               WHERE c2."FamilyID" = f."FamilyID" AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate") programs
+                       FROM "tblChild" c WHERE c."FamilyID" = f."FamilyID" AND c."TermDate" IS NULL) k ON true
+    WHERE n."FamilyNOAID" = noa;
+    IF j IS NULL THEN RETURN; END IF;
+    FOR t IN SELECT table_name FROM information_schema.tables WHERE table_schema = current_schema() AND table_name LIKE 'tlnkFamilyNOA\_%'
+               AND k IN (regexp_replace(substr(table_name, 15), '^DALLAFEN_Default_', ''),
+                         regexp_replace(regexp_replace(substr(table_name, 15), '^DALLAFEN_Default_', ''), '_(Denied|InitialApproval|Termination)$', '')) LOOP
+        EXECUTE format('SELECT to_jsonb(x) - ''FamilyNOAID'' FROM %I x WHERE x."FamilyNOAID" = $1', t) INTO x USING noa;
+        j := j || coalesce(x, '{}');
+    END LOOP;
+    -- What the notice leaves empty prints blank (text), unchecked (flags) or zero (numbers); dates stay empty.
+    SELECT jsonb_object_agg(a.attname, CASE a.atttypid WHEN 'text'::regtype THEN '""'::jsonb WHEN 'boolean'::regtype THEN 'false' ELSE '0' END)
+           || jsonb_strip_nulls(j) INTO j
+    FROM pg_attribute a WHERE a.attrelid = '"rptcFamilyNOARow"'::regclass AND a.attnum > 0
+      AND a.atttypid IN ('text'::regtype, 'boolean'::regtype, 'integer'::regtype, 'numeric'::regtype);
+    RETURN QUERY SELECT (jsonb_populate_record(NULL::"rptcFamilyNOARow", j)).*;
+END
+$$;
+
+DO $$
+DECLARE n text;
+BEGIN
+    FOREACH n IN ARRAY ARRAY['srptFamilyNOA_TALREVAN', 'srptFamilyNOA_Default_Original', 'srptFamilyNOA_ZENROVEX_Default_Termination',
+        'srptFamilyNOA_ZENROVEX_Default_Recertification', 'srptFamilyNOA_ZENROVEX_Default_Denial', 'srptFamilyNOA_ZENROVEX_Default_DelinquentFee',
+        'srptFamilyNOA_ZENROVEX_Default_Change', 'srptFamilyNOA_ZENROVEX_Default_Approval', 'srptFamilyNOA_TALREVAN_ST116_Spanish', 'srptFamilyNOA_TALREVAN_ST116',
+        'srptFamilyNOA_TALREVAN_ST109', 'srptFamilyNOA_TALREVAN_ST115', 'srptFamilyNOA_TALREVAN_ST110A', 'srptFamilyNOA_TALREVAN_ST110B', 'srptFamilyNOA_TALREVAN_ST110',
+        'srptFamilyNOA_TALREVAN_ST113', 'srptFamilyNOA_TALREVAN_ST112', 'srptFamilyNOA_TALREVAN_ST111', 'srptFamilyNOA_TALREVAN_ST114',
+        'srptFamilyNOA_ELRATIA_ST116_Spanish', 'srptFamilyNOA_ELRATIA_ST116', 'srptFamilyNOA_ELRATIA_ST109', 'srptFamilyNOA_ELRATIA_ST115',
+        'srptFamilyNOA_ELRATIA_ST110', 'srptFamilyNOA_ELRATIA_ST113', 'srptFamilyNOA_ELRATIA_ST112', 'srptFamilyNOA_ELRATIA_ST111', 'srptFamilyNOA_ELRATIA_ST114',
+        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
+        'srptFamilyNOA_DALLAFEN_Default_ST113', 'srptFamilyNOA_ST112', 'srptFamilyNOA_DALLAFEN_Default_ST111', 'srptFamilyNOA_VALSATRO_ST112',
+        'srptFamilyNOA_ELRATIA_ST106', 'srptFamilyNOA_VALSATRO_ST106', 'srptFamilyNOA_TALREVAN_ST106',
+        'srptFamilyNOA_ZALDEMEX_Default', 'srptFamilyNOA_DefaultOriginal'] LOOP
+        EXECUTE format('CREATE OR REPLACE FUNCTION %I("criNOAID" integer DEFAULT 0%s) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE sql STABLE AS
+            $f$ SELECT * FROM "rptcFamilyNOA"(%L, "criNOAID") $f$', n, CASE WHEN n LIKE '%ST106' THEN ', "criSpanish" boolean DEFAULT false' ELSE '' END, n);
+    END LOOP;
+END
+$$;
+
+-- The county office of education layout (MIRATIX) marks its boxes with an X.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("FamilyName" text, "StreetAddress" text, "City" text, "Mailed" text, "Given" text, "InitialApproval" text, "Denied" text, "Change" text,
+    "Terminated" text, "CertifiedMail" text, "EffectiveDate" timestamp, "ProgramType" text, "NOADate" timestamp, "AgencyName" text,
+    "AgencyStreetAddress" text, "AgencyCityStateZip" text, "SpecialistName" text, "AgencyPhone" text, "AgencyExtension" text,
+    "Determination" text, "Recertification" text, "FamilyID" integer, "RecertDate" timestamp, "ReviewDate" timestamp, "NeedEffectiveDate"
+    timestamp, "EligibilityEffectiveDate" timestamp, "NOAText" text, "Title5" text, "Title22" text, "EducationCode" text, "BoardPolicy"
+    text, "FundingTerms" text, "OtherJustification" text, "AppealsContact" text, "AppealsContactExtension" text, "OtherText" text,
+    "HoursText" text, "OtherEffectiveDate" timestamp, "HoursEffectiveDate" timestamp, "FeeRateType" text, "PartTimeFee" text, "FullTimeFee"
+    numeric, "OtherChildCareReceipts" text, "FamFeesEffectiveDate" timestamp, "State" text, "ZipCode" text, "FamilyFeeType" text)
+LANGUAGE sql STABLE AS $$
+    SELECT r."FamilyName", r."StreetAddress", r."City", CASE WHEN r."Mailed" THEN 'X' ELSE '' END, CASE WHEN r."Given" THEN 'X' ELSE '' END, CASE WHEN
+           r."InitialApproval" THEN 'X' ELSE '' END, CASE WHEN r."Denied" THEN 'X' ELSE '' END, CASE WHEN r."Change" THEN 'X' ELSE '' END,
+           CASE WHEN r."Terminated" THEN 'X' ELSE '' END, CASE WHEN r."CertifiedMail" THEN 'X' ELSE '' END, r."EffectiveDate",
+           r."ProgramType", r."NOADate", r."AgencyName", r."AgencyStreetAddress", r."AgencyCityStateZip", r."SpecialistName",
+           r."AgencyPhone", r."AgencyExtension", CASE WHEN r."Determination" THEN 'X' ELSE '' END, CASE WHEN r."Recertification" THEN 'X'
+           ELSE '' END, r."FamilyID", r."RecertDate", r."ReviewDate", r."NeedEffectiveDate", r."EligibilityEffectiveDate", r."NOAText", CASE
+           WHEN r."Title5" THEN 'X' ELSE '' END, CASE WHEN r."Title22" THEN 'X' ELSE '' END, CASE WHEN r."EducationCode" THEN 'X' ELSE ''
+           END, CASE WHEN r."BoardPolicy" THEN 'X' ELSE '' END, CASE WHEN r."FundingTerms" THEN 'X' ELSE '' END, CASE WHEN
+           r."OtherJustification" THEN 'X' ELSE '' END, r."AppealsContact", r."AppealsContactExtension", r."OtherText", r."HoursText",
+           r."OtherEffectiveDate", r."HoursEffectiveDate", r."FeeRateType", r."PartTimeFee", r."FullTimeFee", CASE WHEN
+           r."OtherChildCareReceipts" THEN 'X' ELSE '' END, r."FamFeesEffectiveDate", r."State", r."ZipCode", r."FamilyFeeType"
+    FROM "rptcFamilyNOA"('srptFamilyNOA_MIRATIX', "criNOAID") r
+$$;
+
+-- The request for documentation (NOA type 3): a line for each document the notice asks for (in Spanish for a
+-- Spanish notice), on the agency's letterhead with its logo.
+CREATE OR REPLACE FUNCTION "srptRequestForDocumentation"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("RequiredDocument" text, "NOADate" timestamp, "Spanish" boolean, "ProviderList" text, "StreetAddress" text, "EffectiveDate" timestamp,
+    "AgencyName" text, "LogoFile" text, "Extension" text, "ChildList" text, "NOAText" text, "Email" text, "CaseNumberPID" text, "FamilyID"
+    integer, "AgencyFaxNumber" text, "CityState" text, "ZipCode" text, "PrimaryFirstName" text, "PrimaryLastName" text, "FirstName" text,
+    "LastName" text, "AgencyAddress1" text, "AgencyAddress2" text, "AgencyCity" text, "AgencyState" text, "AgencyZipCode" text,
+    "AgencyPhoneNumber" text, "Image" bytea)
+LANGUAGE sql STABLE AS $$
+    SELECT CASE WHEN r."Spanish" THEN coalesce(d."RequiredDocumentSpanish", d."RequiredDocument") ELSE d."RequiredDocument" END, r."NOADate",
+           r."Spanish", r."ProviderList", r."StreetAddress", r."EffectiveDate", r."AgencyName", r."LogoFile", r."Extension", r."ChildList",
+           r."NOAText", r."Email", r."CaseNumberPID", r."FamilyID", r."AgencyFaxNumber", r."CityState", r."ZipCode", r."PrimaryFirstName",
+           r."PrimaryLastName", r."FirstName", r."LastName", r."AgencyAddress1", r."AgencyAddress2", r."AgencyCity", r."AgencyState",
+           r."AgencyZipCode", r."AgencyPhoneNumber", ai."Image"
+    FROM "rptcFamilyNOA"('srptRequestForDocumentation', "criNOAID") r
+    LEFT JOIN "tlnkFamilyNOARequiredDocument" x ON x."FamilyNOAID" = "criNOAID"
+    LEFT JOIN "tlkpRequiredDocument" d ON d."RequiredDocumentID" = x."RequiredDocumentID"
+    LEFT JOIN LATERAL (SELECT i."Image" FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1) ai ON true
+    ORDER BY d."RequiredDocument"
+$$;
+
+-- The notice layouts' sub-reports: the family's need statuses (primary, secondary parent and child) and
+-- eligibilities in force on the notice's effective date, the providers of the schedules it names (else the
+-- family's then), and the children it concerns (those of its schedules, else the family's children).
+CREATE OR REPLACE FUNCTION "rptcFamilyNOAChildren"(noa integer) RETURNS TABLE ("ChildID" integer, "ChildName" text, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT c."ChildID", c."FirstName" || ' ' || c."LastName", c."BirthDate" FROM "tlnkFamilyNOA" n JOIN "tblChild" c ON c."FamilyID" = n."FamilyID"
+    WHERE n."FamilyNOAID" = noa AND (NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = noa)
+          OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x JOIN "tblSchedule" s ON s."ScheduleID" = x."ScheduleID" WHERE x."FamilyNOAID" = noa AND s."ChildID" = c."ChildID"))
+    ORDER BY c."BirthDate"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Default_ST112_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text) LANGUAGE sql STABLE AS $$
+    SELECT "ChildName" FROM "rptcFamilyNOAChildren"("criNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ELRATIA_ST110_Children"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text, "ChildID" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT "ChildName", "ChildID" FROM "rptcFamilyNOAChildren"("criNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ELRATIA_ST112_Children"("criFamilyNOAID" integer DEFAULT 0) RETURNS TABLE ("ChildName" text, "BirthDate" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT "ChildName", "BirthDate" FROM "rptcFamilyNOAChildren"("criFamilyNOAID")
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_Provider"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ProviderStreetAddress" text, "ProviderCityState" text, "ProviderZip" text)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT p."ProviderID", p."ProviderName", concat_ws(' ', p."Address1", p."Address2"), p."City" || ', ' || p."State", p."ZipCode"
+    FROM "tlnkFamilyNOA" n JOIN "tblChild" c ON c."FamilyID" = n."FamilyID" JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
+    JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND s."StartDate" <= n."EffectiveDate" AND coalesce(s."StopDate", 'infinity') >= n."EffectiveDate"
+      AND (NOT EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = n."FamilyNOAID")
+           OR EXISTS (SELECT 1 FROM "tlnkFamilyNOAChildSchedule" x WHERE x."FamilyNOAID" = n."FamilyNOAID" AND x."ScheduleID" = s."ScheduleID"))
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX_Eligibility"("criNOAID" integer DEFAULT 0) RETURNS TABLE ("FamilyEligibilityID" integer, "Eligibility" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."FamilyEligibilityID", e."Eligibility" FROM "tlnkFamilyNOA" n JOIN "tlnkFamilyEligibility" x ON x."FamilyID" = n."FamilyID"
+    JOIN "tlkpEligibility" e ON e."EligibilityID" = x."EligibilityID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
+    ORDER BY e."Eligibility"
+$$;
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_MIRATIX_Need_CARENET"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("PrimaryNeedStatus" text, "SecondaryNeedStatus" text, "ChildNeedStatus" text) LANGUAGE sql STABLE AS $$
+    SELECT string_agg(s."NeedStatus", ', ') FILTER (WHERE coalesce(x."FamilyMemberID", 1) = 1),
+           string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" = 2), string_agg(s."NeedStatus", ', ') FILTER (WHERE x."FamilyMemberID" > 2)
+    FROM "tlnkFamilyNOA" n JOIN "tlnkFamilyNeedStatus" x ON x."FamilyID" = n."FamilyID" JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
+    WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
+$$;
+
+-- Bulk notices of action (J160, from the A/R aging or the recertification list): a notice for each family the list
+-- gives, of the type, dates, texts, actions and distribution chosen (the effective date, when none is given, the
+-- family's certification stop plus NumberOfDays), with the documents asked for; the new notices, which the bulk
+-- report prints each in its layout. The names the code calls the old default layout by are both served.
+CREATE OR REPLACE FUNCTION "rptcFamilyNOABulk"(fams integer[], stops timestamp[], typ integer, noadate timestamp, eff timestamp, days integer,
+    appeal timestamp, txt text, just text, f_init boolean, f_denied boolean, f_change boolean, f_pay boolean, f_delinq boolean, f_term boolean,
+    f_det boolean, f_ref boolean, f_inel boolean, f_rcpt boolean, f_reqchg boolean, f_check boolean, f_recert boolean, mailed boolean,
+    given boolean, certified boolean, other boolean, otherdesc text, tracking text, printaddr integer, usr integer, givedate timestamp, docs text)
+RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)
+LANGUAGE sql VOLATILE AS $$
+    WITH ins AS (
+        INSERT INTO "tlnkFamilyNOA" ("FamilyNOAID", "FamilyID", "Spanish", "NOADate", "EffectiveDate", "AppealDate", "NOAText", "ActionJustification",
+            "ReportFormat", "PrintAddress", "InitialApproval", "Denied", "Change", "Recertification", "Determination", "Terminated", "PaymentChange",
+            "DelinquentFee", "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "TypeOfChangeHours", "TypeOfChangeRate",
+            "TypeOfChangeLeaveOfAbsence", "TypeOfChangeOther", "Given", "GiveDate", "CertifiedMail", "Mailed", "OtherDistribution", "OtherDistributionDesc",
+            "TrackingNumber", "OtherChildCareReceipts", "ExcludePrivateScheduleHours", "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms",
+            "OtherJustification", "Printed", "SpecialistID", "EntryUserID", "EntryDate")
+        SELECT (SELECT coalesce(max(x."FamilyNOAID"), 0) FROM "tlnkFamilyNOA" x) + row_number() OVER (ORDER BY f."PrimaryLastName", f."FamilyID"),
+               f."FamilyID", coalesce(f."Spanish", false), coalesce(noadate, current_date), coalesce(eff, l.stop + coalesce(days, 0) * interval '1 day', current_date),
+               appeal, txt, just, coalesce(typ, 1), coalesce(printaddr, 1), f_init, f_denied, f_change, f_recert, f_det, f_term, f_pay, f_delinq, f_ref, f_inel,
+               f_rcpt, f_reqchg, f_check, false, false, false, false, given, givedate, certified, mailed, other, otherdesc, tracking,
+               false, false, false, false, false, false, false, false, false,
+               (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1), usr, now()
+        FROM (SELECT DISTINCT ON (u.fam) u.fam, u.stop FROM unnest(fams, stops) u(fam, stop)) l JOIN "tblFamily" f ON f."FamilyID" = l.fam
+        RETURNING *),
+    doc AS (INSERT INTO "tlnkFamilyNOARequiredDocument" ("FamilyNOAID", "RequiredDocumentID")
+            SELECT ins."FamilyNOAID", d::int FROM ins, unnest(string_to_array(docs, ',')) d WHERE trim(d) <> '' RETURNING 1)
+    SELECT ins."FamilyNOAID", ins."ReportFormat", ins."Spanish", ins."Change", ins."Denied", ins."InitialApproval", ins."Terminated", ins."Determination",
+           ins."PaymentChange", ins."Referral", ins."Ineligibility", ins."Checklist", ins."ReqRcpt", ins."ReqChange", ins."FamilyID"
+    FROM ins ORDER BY ins."FamilyNOAID"
+$$;
+DO $$
+DECLARE
+    common text := '"criNOADate" timestamp DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL, "criNumberOfDays" integer DEFAULT NULL,
+    "criNOAText" text DEFAULT NULL, "criActionJustification" text DEFAULT NULL, "criInitialApproval" boolean DEFAULT false, "criDenied" boolean DEFAULT false,
+    "criChange" boolean DEFAULT false, "criPaymentChange" boolean DEFAULT false, "criDelinquentFee" boolean DEFAULT false, "criTerminated" boolean DEFAULT false,
+    "criDetermination" boolean DEFAULT false, "criReferral" boolean DEFAULT false, "criIneligibility" boolean DEFAULT false, "criReqRcpt" boolean DEFAULT false,
+    "criReqChange" boolean DEFAULT false, "criChecklist" boolean DEFAULT false, "criRecertification" boolean DEFAULT false, "criMailed" boolean DEFAULT false,
+    "criGiven" boolean DEFAULT false, "criCertifiedMail" boolean DEFAULT false, "criOtherDistribution" boolean DEFAULT false,
+    "criOtherDistributionDesc" text DEFAULT NULL, "criTrackingNumber" text DEFAULT NULL, "criReportFormat" integer DEFAULT 1,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criGiveDate" timestamp DEFAULT NULL';
+    ret text := 'RETURNS TABLE ("FamilyNOAID" integer, "FamilyNOATypeID" integer, "Spanish" boolean, "Change" boolean, "Denied" boolean, "InitialApproval" boolean,
+               "Terminated" boolean, "Determination" boolean, "PaymentChange" boolean, "Referral" boolean, "Ineligibility" boolean,
+               "Checklist" boolean, "ReqRcpt" boolean, "ReqChange" boolean, "FamilyID" integer)';
+    pass text := '"criReportFormat", "criNOADate", "criEffectiveDate", "criNumberOfDays", "criAppealDate", "criNOAText",
+        "criActionJustification", "criInitialApproval", "criDenied", "criChange", "criPaymentChange", "criDelinquentFee", "criTerminated", "criDetermination",
+        "criReferral", "criIneligibility", "criReqRcpt", "criReqChange", "criChecklist", "criRecertification", "criMailed", "criGiven", "criCertifiedMail",
+        "criOtherDistribution", "criOtherDistributionDesc", "criTrackingNumber", "criPrintAddress", "criUserID", "criGiveDate"';
+BEGIN
+    EXECUTE format('CREATE OR REPLACE FUNCTION "srptFamilyRecertification_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criAppealDate" timestamp DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criSortOption" integer DEFAULT 1, "criFamilyTerm" integer DEFAULT 1, "criChildTerm" integer DEFAULT 1, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criLanguage" integer DEFAULT 2, "criRequireActiveSchedule" boolean DEFAULT false, "criRequireDocumentIDs" text DEFAULT NULL,
+    %1$s) %2$s LANGUAGE sql VOLATILE AS $f$
+    WITH r AS (SELECT * FROM "srptFamilyRecertification"("criDivisionID", "criSpecialistID", "criProgramGroupID", NULL, "criStartDate", "criStopDate",
+                   "criSortOption", "criFamilyTerm", "criChildTerm", "criAgencyOwnedCenter", "criLanguage", "criRequireActiveSchedule"))
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), %3$s,
+        "criRequireDocumentIDs")
+    $f$', common, ret, pass);
+    EXECUTE format('CREATE OR REPLACE FUNCTION "srptARAging_FamilyNOA"("criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
+    "criAppealDate" timestamp DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criSortBySpecialist" integer DEFAULT 0, "criDataSource" integer DEFAULT 0,
+    "criARAgingCategory" integer DEFAULT 0, "criFamilyTermShow" integer DEFAULT 0, "criFamilyTermFrom" timestamp DEFAULT NULL,
+    "criFamilyTermTo" timestamp DEFAULT NULL, "criExcludeBalance" integer DEFAULT 0, "criTANF" integer DEFAULT 2, "criVoid" integer DEFAULT 0,
+    "criProviderID" integer DEFAULT NULL, "criLanguage" integer DEFAULT 2,
+    %1$s) %2$s LANGUAGE sql VOLATILE AS $f$
+    WITH r AS (SELECT * FROM "srptARAging"("criDivisionID", "criFamilyID", "criProgramGroupID", "criProgramID", "criStartDate", "criStopDate",
+                   "criSpecialistID", "criSortBySpecialist", "criDataSource", "criARAgingCategory", "criFamilyTermShow", "criFamilyTermFrom",
+                   "criFamilyTermTo", "criExcludeBalance", "criTANF", "criVoid", "criProviderID", "criLanguage"))
+    SELECT * FROM "rptcFamilyNOABulk"((SELECT array_agg(r."FamilyID") FROM r), (SELECT array_agg(r."CertStopDate") FROM r), %3$s, NULL)
+    $f$', common, ret, pass);
+END
 $$;
