@@ -5135,12 +5135,6 @@ CREATE TABLE IF NOT EXISTS "tblFamilyFeeStatementSetting" (
     "RemittanceState" text,
     "RemittanceZip" text
 );
--- case-child-provider: a notice generated from a child's program or schedule (GenerateNOA) is saved without a key: it
--- takes the next number of the FamilyNOAID counter, the one FamilyNOAController takes through GetNextID.
-CREATE TRIGGER "tlnkFamilyNOA_NextID" BEFORE INSERT ON "tlnkFamilyNOA" FOR EACH ROW EXECUTE FUNCTION "NextIDFromCounter"('FamilyNOAID');
--- case-child-provider: the schedule screens list the family fee descriptions after their own "Private/Full Fee",
--- keyed 1 (ScheduleController.Show, Enrollment): the descriptions are numbered from 2.
-ALTER TABLE "tblFamilyFeeDescription" ALTER COLUMN "FamilyFeeDescriptionID" RESTART WITH 2;
 -- reports-d: the budget projection's results (spCalc option 2, ProjectionReportController.ProcessProjection): each
 -- schedule line's projected payment a month, read by the projection report (srptProjection).
 CREATE TABLE IF NOT EXISTS "tblProjectionResult" (

@@ -465,6 +465,11 @@ BEGIN
 END
 $$;
 
+-- case-child-provider: the schedule screens list the family fee descriptions after their own "Private/Full Fee",
+-- keyed 1 (ScheduleController.Show, Enrollment): the descriptions are numbered from 2.
+SELECT setval(pg_get_serial_sequence('"tblFamilyFeeDescription"', 'FamilyFeeDescriptionID'),
+              greatest(2, (SELECT coalesce(max("FamilyFeeDescriptionID"), 0) + 1 FROM "tblFamilyFeeDescription")), false);
+
 -- case-child-provider: the form control properties the child screens read (ChildController reads
 -- frmChild.Dec2Age's Visible property to decide whether the fiscal-year age shows; hidden here).
 INSERT INTO "tlkpProperty" ("PropertyType", "PropertyName", "PropertyAlias")

@@ -240,53 +240,6 @@ Public Class ChildProviderScreenTests
         Assert.Contains(If(fields.Contains("{d}"), digits, unique), Site.GetPage("/CaseManagement/" & fill(tab)))
     End Sub
 
-    ''' <summary>
-    ''' A family note saved with "send message" is sent to the family's phone it names: kept as a text sent to the family,
-    ''' and the note's last-sent date set.
-    ''' </summary>
-    <Fact>
-    Public Sub FamilyNoteSentAsMessageIsKeptAsATextToTheFamily()
-        Dim familyID = ChildProviderData.NewFamily()
-        Dim text = "Note " & TestData.UniqueText()
-        Dim contactID, typeID As Integer
-        Using db As New CAREEntities
-            Dim contact As New FamilyContact With {.FamilyID = familyID, .ContactTypeID = 1, .ParentTypeID = 1, .Detail = "5551230000", .AddSMS = True}
-            Dim type As New FamilyNoteType With {.Name = "Type " & text, .Code = "01"}
-            db.FamilyContacts.AddObject(contact)
-            db.FamilyNoteTypes.AddObject(type)
-            db.SaveChanges()
-            contactID = contact.ID
-            typeID = type.ID
-        End Using
-        Site.Post("/CaseManagement/Family/" & familyID & "/CaseNotes/Create?parentId=0", "FamilyID", familyID.ToString(), "NotesDate", "01/05/2027",
-                  "Notes", text, "FamilyNoteTypeID", typeID.ToString(), "FamilyCommunicationID", contactID.ToString(), "Viewed", "false", "SendMessage", "true")
-        Using db As New CAREEntities
-            Assert.Equal(Date.Today, db.FamilyCaseNotes.Single(Function(n) n.Notes = text).LastSentDate.Value)
-        End Using
-        Assert.Equal(1L, AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = @p0 AND ""Message"" = @p1", familyID, text))
-    End Sub
-
-    ''' <summary>A notice's ST1-10A provider documents: those assigned on the selector are listed as the notice's, the others not.</summary>
-    <Fact>
-    Public Sub NoticeListsTheProviderDocumentsAssignedToIt()
-        Dim familyID = ChildProviderData.NewFamily()
-        Dim assigned As New FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument With {.Code = "A", .Name = "License " & TestData.UniqueText()}
-        Dim other As New FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument With {.Code = "B", .Name = "Rates " & TestData.UniqueText()}
-        Dim noa As New FamilyNOA With {.FamilyID = familyID, .NOADate = Date.Today, .EffectiveDate = Date.Today}
-        Using db As New CAREEntities
-            db.FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocuments.AddObject(assigned)
-            db.FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocuments.AddObject(other)
-            db.FamilyNOAs.AddObject(noa)
-            db.SaveChanges()
-        End Using
-        Dim query = noa.ID & "?parentID=" & familyID & "&docType=0"
-        Site.Post("/CaseManagement/FamilyNOA/Update_DALLAFEN_TALREVAN_ST110A_Documents/" & query, "assigned_documents", assigned.ID.ToString(),
-                  "ViewURL", "~/Areas/CaseManagement/Views/FamilyNOA/DALLAFEN/TALREVAN/ProviderDocumentSelector.ascx")
-        Dim listed = Site.GetPage("/CaseManagement/FamilyNOA/DALLAFEN_TALREVAN_Documents/" & query)
-        Assert.Contains(assigned.Name, listed)
-        Assert.DoesNotContain(other.Name, listed)
-    End Sub
-
     ''' <summary>J002's check: best-interest absence days are counted in the fiscal year against the maximum option.</summary>
     <Fact>
     Public Sub AbsenceValidationCountsBestInterestDaysAgainstTheMaximum()

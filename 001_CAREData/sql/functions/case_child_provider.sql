@@ -106,15 +106,6 @@ LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode")
 $$;
 
--- GetNOATemplateID: the template that GenerateNOA takes when none was chosen (the one the count found), the first of
--- NOATemplateList; 0 when there is none.
-CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
-    "criNOACategoryCode" text DEFAULT NULL)
-RETURNS smallint
-LANGUAGE sql STABLE AS $$
-    SELECT coalesce((SELECT "NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") LIMIT 1), 0)::smallint
-$$;
-
 -- ScheduleController.MaximumEnrollmentCheck: 1 when the provider (classroom) has a maximum enrollment and as many
 -- other children as that already have a schedule with it in effect today, so the child would go over it; else 0.
 CREATE OR REPLACE FUNCTION "Schedule_MaxEnrollmentProvider"("criProviderID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL)
@@ -1011,38 +1002,4 @@ LANGUAGE sql AS $$
           AND coalesce(n."StartDate", '-infinity') <= coalesce(s."StopDate", 'infinity')
           AND coalesce(n."StopDate", 'infinity') >= coalesce(s."StartDate", '-infinity'))
     WHERE s."ChildID" = "criChildID"
-$$;
-
--- FamilyCaseNoteRepository.SendMessage (a family note saved with "send message"): the note's text is sent to the
--- family communication it names (a phone number at its carrier's text gateway), kept as a text sent to the family
--- (tblSMSSend, object type 0) by the user who last saved the note, and the note's LastSentDate becomes today.
-CREATE OR REPLACE FUNCTION "spSendNoteAsMessage"("crifamilyNoteID" integer DEFAULT NULL)
-RETURNS void
-LANGUAGE sql AS $$
-    INSERT INTO "tblSMSSend" ("ObjectTypeID", "ObjectID", "Message", "UserID", "SendDate")
-    SELECT 0, n."FamilyID", n."Notes", coalesce(n."UpdateUserID", n."EntryUserID"), localtimestamp
-    FROM "tlnkFamilyNotes" n JOIN "tlnkFamilyCommunication" c ON c."FamilyCommunicationID" = n."FamilyCommunicationID"
-    WHERE n."FamilyNotesID" = "crifamilyNoteID";
-    UPDATE "tlnkFamilyNotes" n SET "LastSentDate" = current_date
-    WHERE n."FamilyNotesID" = "crifamilyNoteID" AND n."FamilyCommunicationID" IS NOT NULL;
-$$;
-
--- FamilyNOARepository.ProviderOtherDocuments / participantOtherDocuments (a notice's ST1-10A form): the provider's
--- (participant's) other documents linked to the notice (criAssigned 1), or the others, by name.
-CREATE OR REPLACE FUNCTION "ProviderOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
-RETURNS SETOF "tlkpProviderOtherDocuments_ST110A"
-LANGUAGE sql STABLE AS $$
-    SELECT d.* FROM "tlkpProviderOtherDocuments_ST110A" d
-    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAProviderOtherDocuments_ST110A" l
-                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ProviderOtherDocumentsID" = d."ProviderOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
-    ORDER BY d."ProviderOtherDocuments"
-$$;
-
-CREATE OR REPLACE FUNCTION "ParticipantOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
-RETURNS SETOF "tlkpParticipantOtherDocuments_ST110A"
-LANGUAGE sql STABLE AS $$
-    SELECT d.* FROM "tlkpParticipantOtherDocuments_ST110A" d
-    WHERE EXISTS (SELECT 1 FROM "tlnkFamilyNOAParticipantOtherDocuments_ST110A" l
-                  WHERE l."FamilyNOAID" = "criFamilyNOAID" AND l."ParticipantOtherDocumentsID" = d."ParticipantOtherDocumentsID") = (coalesce("criAssigned", 0) = 1)
-    ORDER BY d."ParticipantOtherDocuments"
 $$;
