@@ -5077,16 +5077,15 @@ ALTER TABLE "tblAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
 ALTER TABLE "tarcAPLedger" ADD COLUMN IF NOT EXISTS "CheckID" integer;
 -- case-family: a new family takes the next number of the FamilyID counter (spGetNextID), the one the E-List import
 -- takes through GetNextID: FamilyRepository.Create leaves FamilyID to the database.
--- (The key column, named as its counter, is the trigger's argument.)
-CREATE FUNCTION "NextIDFromCounter"() RETURNS trigger LANGUAGE plpgsql AS $$
+CREATE FUNCTION "tblFamily_NextID"() RETURNS trigger LANGUAGE plpgsql AS $$
 BEGIN
-    IF coalesce((to_jsonb(NEW) ->> TG_ARGV[0])::integer, 0) = 0 THEN
-        NEW := jsonb_populate_record(NEW, jsonb_build_object(TG_ARGV[0], "spGetNextID"(TG_ARGV[0])));
+    IF coalesce(NEW."FamilyID", 0) = 0 THEN
+        NEW."FamilyID" := "spGetNextID"('FamilyID');
     END IF;
     RETURN NEW;
 END
 $$;
-CREATE TRIGGER "tblFamily_NextID" BEFORE INSERT ON "tblFamily" FOR EACH ROW EXECUTE FUNCTION "NextIDFromCounter"('FamilyID');
+CREATE TRIGGER "tblFamily_NextID" BEFORE INSERT ON "tblFamily" FOR EACH ROW EXECUTE FUNCTION "tblFamily_NextID"();
 -- case-family: a notice's action-form record takes the notice's own FamilyNOAID (FamilyNOAController.DisplayActionForm
 -- creates it with FamilyNOAID set), as the other action-form tables do.
 ALTER TABLE "tlnkFamilyNOA_TALREVAN_ST110A" ALTER COLUMN "FamilyNOAID" DROP IDENTITY;
