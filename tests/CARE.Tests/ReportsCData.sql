@@ -21,7 +21,8 @@ DECLARE
     ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
     ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
     att int := (SELECT coalesce(max("AttendanceID"), 0) + 1 FROM "tblAttendance");
-    abt int := (SELECT coalesce(max("AbsenceTypeID"), 0) + 1 FROM "tlkpAbsenceType");
+    -- One absence type serves every test (its key is a byte).
+    abt int := (SELECT min("AbsenceTypeID") FROM "tlkpAbsenceType" WHERE "AbsenceType" = 'Ill (reports-c)');
     grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
     fst int := (SELECT coalesce(max("FoodProgramEligibilityStatusID"), 0) FROM "tlkpFoodProgramEligibilityStatus");
     fpe int := (SELECT coalesce(max("FoodProgramEligibilityID"), 0) FROM "tlkpFoodProgramEligibility");
@@ -78,7 +79,10 @@ BEGIN
         "Breakfast", "Lunch", "Snack", "Dinner")
     VALUES (att, kid, prov, cls, '2026-03-02', 8, pt, false, false, false, false), (att + 1, kid, prov, cls, '2026-03-03', 5, pt, false, false, false, false),
            (att + 2, kid, prov, cls, '2026-02-02', 8, pt, false, false, false, false);
-    INSERT INTO "tlkpAbsenceType" ("AbsenceTypeID", "AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive") VALUES (abt, 'Ill __T__', 'I', true, false);
+    IF abt IS NULL THEN
+        INSERT INTO "tlkpAbsenceType" ("AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive") VALUES ('Ill (reports-c)', 'I', true, false)
+        RETURNING "AbsenceTypeID" INTO abt;
+    END IF;
     INSERT INTO "tblChildAbsence" ("ChildAbsenceID", "AbsenceTypeID", "ChildID", "AbsenceStartDate", "AbsenceStopDate")
     VALUES ((SELECT coalesce(max("ChildAbsenceID"), 0) + 1 FROM "tblChildAbsence"), abt, kid, '2026-03-04', '2026-03-04');
     INSERT INTO "tblFixedPayment" ("FixedPaymentID", "ChildID", "ProviderID", "ProgramID", "Description", "Amount", "StartDate", "StopDate", "Recurrence", "PaymentTypeID")
