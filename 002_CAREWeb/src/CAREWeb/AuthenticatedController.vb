@@ -10,6 +10,12 @@ Namespace CAREWeb
     Public MustInherit Class AuthenticatedController
         Inherits Controller
 
+        ''' <summary>Mono's response stream takes no empty buffer: an empty file (an export with no rows) goes out as an empty stream.</summary>
+        Protected Overrides Sub OnActionExecuted(filterContext As ActionExecutedContext)
+            Dim file = TryCast(filterContext.Result, FileContentResult)
+            If file IsNot Nothing AndAlso file.FileContents.Length = 0 Then filterContext.Result = New FileStreamResult(New IO.MemoryStream(), file.ContentType) With {.FileDownloadName = file.FileDownloadName}
+            MyBase.OnActionExecuted(filterContext)
+        End Sub
     End Class
 
 End Namespace
