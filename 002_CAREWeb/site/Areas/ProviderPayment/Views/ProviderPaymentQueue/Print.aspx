@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Pre-voucher report</h2>
     <form method="post" action="<%= Url.Action("DisplayReport", "PreVoucherReport", New With {.Area = "Reports"}) %>">
-        <input type="hidden" name="ReportFormat" value="<%= Html.AttributeEncode(ViewData("ReportFormatOption")) %>" />
+        <label>Layout <select name="ReportFormat"><option value="1">Summary</option><option value="2" selected="selected">Detail summary</option><option value="3">Detail</option><option value="4">Control number</option><option value="5">Grand total</option></select></label>
         <label>Division <input type="text" name="DivisionID" value="0" /></label>
         <label>Submitted from <input type="text" name="DateSubmittedFrom" /></label>
         <label>to <input type="text" name="DateSubmittedTo" /></label>
