@@ -254,6 +254,14 @@ Public Class ReportsCTests
         ' The approval in the default staff layout: the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
         AssertPdf(Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()), "[X] Services Approved to Begin:", "Pat Fam" & T,
                   "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
+        ' With the fee projection on, the twelve months from the effective month (March 2026) and the family's projected fee in each.
+        Sql("INSERT INTO ""tblFamilyFeeProjectionResult"" (""FamilyID"", ""ChildID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"") " &
+            "VALUES (" & Fam & ", " & Kid & ", '2026-03-02', '2026-03-06', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-06', '2026-04-10', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-13', '2026-04-17', 1, 1, 1, 2.5, 5, 12.5)")
+        AssertPdf(WithOption("EnableNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())),
+                  "Mar 2026", "Feb 2027", "20.00", "32.50", "0.00")
+        ' The same under the state layout (notice type 5) with its own option.
+        Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 5 WHERE ""FamilyNOAID"" = " & noa)
+        AssertPdf(WithOption("EnableCDSSNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())), "Mar 2026", "32.50")
         ' The letter (type 6) from its specialist.
         AssertPdf(Post("/Reports/FamilyNOAReport/DisplayReport", "ID", (noa + 1).ToString()), "Dear Pat Fam" & T & ":", "Letter " & T, "Sam Spec" & T)
     End Sub

@@ -2109,3 +2109,19 @@ BEGIN
     $f$', common, ret, pass);
 END
 $$;
+
+-- J160: the family fee projection under a notice of action (options EnableNOAFamilyFeeProjection / EnableCDSSNOAFamilyFeeProjection):
+-- the twelve months from the first of the notice's effective month, a row of month names and a row of the family's projected fee
+-- in each month (tblFamilyFeeProjectionResult, by the month its period starts).
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_FamilyFeeProjection"("criNOAID" integer DEFAULT 0)
+RETURNS TABLE ("Proj1" text, "Proj2" text, "Proj3" text, "Proj4" text, "Proj5" text, "Proj6" text,
+               "Proj7" text, "Proj8" text, "Proj9" text, "Proj10" text, "Proj11" text, "Proj12" text)
+LANGUAGE sql STABLE AS $$
+    WITH m AS (
+        SELECT i, to_char(d, 'Mon YYYY') lbl, to_char(coalesce((SELECT sum(r."Total") FROM "tblFamilyFeeProjectionResult" r
+                   WHERE r."FamilyID" = n."FamilyID" AND r."StartDate" >= d AND r."StartDate" < d + interval '1 month'), 0), 'FM999999990.00') fee
+        FROM "tlnkFamilyNOA" n, generate_series(0, 11) i, LATERAL (SELECT date_trunc('month', n."EffectiveDate") + i * interval '1 month' d) x
+        WHERE n."FamilyNOAID" = "criNOAID"),
+    a AS (SELECT array_agg(lbl ORDER BY i) l, array_agg(fee ORDER BY i) f FROM m HAVING count(*) > 0)
+    SELECT v[1], v[2], v[3], v[4], v[5], v[6], v[7], v[8], v[9], v[10], v[11], v[12] FROM a, LATERAL (VALUES (1, a.l), (2, a.f)) r(k, v) ORDER BY k
+$$;
