@@ -1675,32 +1675,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."ProviderID", x."SortByLastName", x."SortByFirstName", x."ChildLastName", x."ChildFirstName", x."ScheduleID", x."ScheduleMonth"
 $$;
 
--- The number of attendance sheets the criteria select (the screen's count before printing). A table, so that it is planned
--- with the criteria's values (as a single value its query was planned without them and ran for minutes on many schedules).
-CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
-    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
-    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
-    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
-    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
-    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
-    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
-    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
-    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
-    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
-    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
-    "criReportFormatID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProviderSpecialistID" integer DEFAULT 0,
-    "criPaymentTechnicianID" integer DEFAULT 0) RETURNS TABLE ("TimeSheetCount" integer)
-LANGUAGE sql STABLE AS $$
-    SELECT count(*)::int FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
-        "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart", "criProviderStop",
-        "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop", "criProgramGroupID",
-        "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter") t
-    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
-    WHERE (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
-      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
-      AND (coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0)
-$$;
-
 -- The sheets the criteria select, counted per provider.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_CountByProvider"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
@@ -1724,6 +1698,36 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
     WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR t."TimeSheetID" IS NULL OR coalesce("criTimeSheetIDStart", 0) <> 0
     GROUP BY p."ProviderID", p."ProviderName" ORDER BY p."ProviderName"
+$$;
+
+-- The number of attendance sheets the criteria select (the screen's count before printing). A table, so that it is planned
+-- with the criteria's values (as a single value its query was planned without them and ran for minutes on many schedules).
+CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
+    "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
+    "criProviderAPID" text DEFAULT NULL, "criMultipleSites" integer DEFAULT 2, "criReprint" boolean DEFAULT false, "criProviderStart" text DEFAULT NULL,
+    "criProviderStop" text DEFAULT NULL, "criClassroomID" integer DEFAULT 0, "criProviderTypeID" integer DEFAULT 0, "criAgencyOwnedCenter" integer DEFAULT 2,
+    "criFamilyID" integer DEFAULT 0, "criFamilyStart" text DEFAULT NULL, "criFamilyStop" text DEFAULT NULL, "criChildID" integer DEFAULT 0,
+    "criChildStart" text DEFAULT NULL, "criChildStop" text DEFAULT NULL, "criScheduleID" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
+    "criSpecialistID" integer DEFAULT 0, "criUserID" integer DEFAULT NULL, "criSortBy" integer DEFAULT 1, "criLogJob" boolean DEFAULT false,
+    "criBlank" boolean DEFAULT false, "criProviderAddress" integer DEFAULT 1, "criFamilyAddress" integer DEFAULT 1, "criTimeSheetIDStart" integer DEFAULT 0,
+    "criTimeSheetIDStop" integer DEFAULT 0, "criGenerateHistory" boolean DEFAULT false, "criIncludePreviouslyPrintedTimesheets" boolean DEFAULT false,
+    "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
+    "criReportFormatID" text DEFAULT NULL, "criProgramGroupID" integer DEFAULT 0, "criProviderSpecialistID" integer DEFAULT 0,
+    "criPaymentTechnicianID" integer DEFAULT 0) RETURNS TABLE ("TimeSheetCount" integer)
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(t."TimeSheetCount"), 0)::int FROM "srptTimeSheet_CountByProvider"(
+        "criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates",
+        "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites",
+        "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter",
+        "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID",
+        "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress",
+        "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory",
+        "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless",
+        "criProgramGroupID") t
+    JOIN "tblProvider" p ON p."ProviderID" = t."ProviderID"
+    WHERE (coalesce("criProviderSpecialistID", 0) = 0 OR p."ProviderSpecialistID" = "criProviderSpecialistID")
+      AND (coalesce("criPaymentTechnicianID", 0) = 0 OR p."PaymentTechnician" = "criPaymentTechnicianID")
 $$;
 
 -- The attendance sheet due date for a service month's stop date: the system option TimeSheetDueDay (day of the
