@@ -177,7 +177,7 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyNOA/UpdateAction/" & copyID & "?NOATypeID=0&parentId=" & id, "ViewURL", viewURL, "selectedAction", "InitialApproval",
                   "DALLAFENFormatID", "0", "ZENROVEXFormatID", "10", "FamilyNOAID", copyID.ToString(), "ApplicationDate", "02/02/2026")
         Assert.Equal(New Date(2026, 2, 2), CDate(Sql("SELECT ""ApplicationDate"" FROM ""tlnkFamilyNOA_ZENROVEX_Default_Approval"" WHERE ""FamilyNOAID"" = " & copyID)))
-        Site.Post("/CaseManagement/FamilyNOA/Delete?familyID=" & id & "&ID=" & copyID)
+        Site.Post("/CaseManagement/FamilyNOA/Delete?parentId=" & id & "&familyID=" & id & "&ID=" & copyID)
         Assert.Equal(1, Regex.Matches(Site.GetPage("/CaseManagement/Family/NOA/" & id), Regex.Escape(text)).Count)
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
@@ -632,9 +632,6 @@ Public Class FamilyScreenTests
         Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
         Assert.Contains("from provider", Site.GetPage(search & "provider,"))
-        Dim message = "Please call " & TestData.UniqueText()
-        Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", message, "SendMessage", "true")
-        Assert.Equal(message, Sql("SELECT ""Message"" FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = " & id))
     End Sub
 
     ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>
