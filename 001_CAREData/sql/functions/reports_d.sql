@@ -1762,12 +1762,12 @@ RETURNS TABLE ("FooterAgency1_Location" text, "FooterAgency1_Telephone" text, "F
                "FooterAgency6_Telephone" text, "FooterAgency6_Address" text, "LogoFile" text, "PlacerLogoFile" text, "PlacerAgencyName" text,
                "PlacerAgencyPhone" text, "PlacerAgencyAddress" text)
 LANGUAGE sql STABLE AS $$
-    WITH a AS (SELECT x.*, concat_ws(', ', x."Address1", x."City", x."State" || ' ' || x."ZipCode") addr FROM "tblAgency" x)
     SELECT a1."Location", a1."Phone", a1.addr, a1."Website", a2."Location", a2."Phone", a2.addr, concat_ws(' / ', a2."Phone", a2."FaxNumber"),
-           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr, f."LogoFile", f."LogoFile", f."AgencyName", f."Phone", f.addr
+           a5."Location", a5."Phone", a5.addr, a6."Location", a6."Phone", a6.addr, f."LogoFile", f."LogoFile", f."AgencyName", f."Phone", fa.addr
     FROM (SELECT 1) x
-    LEFT JOIN a a1 ON a1."AgencyID" = 1 LEFT JOIN a a2 ON a2."AgencyID" = 2 LEFT JOIN a a5 ON a5."AgencyID" = 5 LEFT JOIN a a6 ON a6."AgencyID" = 6
-    LEFT JOIN LATERAL (SELECT * FROM a ORDER BY a."AgencyID" LIMIT 1) f ON true
+    LEFT JOIN "rptbAgencyFooter"(1) a1 ON true LEFT JOIN "rptbAgencyFooter"(2) a2 ON true
+    LEFT JOIN "rptbAgencyFooter"(5) a5 ON true LEFT JOIN "rptbAgencyFooter"(6) a6 ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1) f ON true LEFT JOIN LATERAL "rptbAgencyFooter"(f."AgencyID") fa ON true
 $$;
 
 -- The columns of a notice of action's rows (srptProviderNOA and the certificate layouts that print the same rows).
