@@ -1701,7 +1701,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The number of attendance sheets the criteria select (the screen's count before printing). A table, so that it is planned
--- with the criteria's values (as a single value its query was planned without them and ran for minutes on many schedules).
+-- with the criteria's values.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Count"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
     "criLimitByChildTermDate" boolean DEFAULT false, "criLimitByFamilyTermDate" boolean DEFAULT false, "criProviderID" integer DEFAULT 0,
