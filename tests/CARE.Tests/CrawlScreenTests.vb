@@ -1,3 +1,6 @@
+Imports System.Net
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' Failures that the crawl of every menu screen found (crawl-report.md), each through its screen over HTTP.
 ''' </summary>
@@ -18,14 +21,29 @@ Public Class CrawlScreenTests
         Assert.Equal("", file)
     End Sub
 
-    ''' <summary>The print forms of the payment queue and the voucher history post a layout (and the history a sort) that the reports take: a PDF.</summary>
+    ''' <summary>
+    ''' The print forms of the payment queue and the voucher history, posted as they open, print the rows of
+    ''' ReportsDData.sql's payment (voucher 7002) in the report's detail summary layout.
+    ''' </summary>
     <Theory>
-    <InlineData("ProviderPaymentQueue", "PreVoucherReport", "DivisionID=0&MethodOfPayment=0&PayFamily=2&fixedPayments=2&OnHold=2&SortBy=0")>
-    <InlineData("ProviderPaymentHistory", "VoucherReport", "DivisionID=0&SortBy=0,0")>
-    Public Sub PrintFormsOfQueueAndHistoryGiveAPdf(screen As String, report As String, criteria As String)
+    <InlineData("ProviderPaymentQueue", "ProviderID_Criteria", "{P}")>
+    <InlineData("ProviderPaymentHistory", "VoucherIDFrom", "7002")>
+    Public Sub PrintFormsOfQueueAndHistoryPrintTheirRows(screen As String, criterion As String, value As String)
+        Dim T = "W" & Guid.NewGuid().ToString("N").Substring(0, 7)
+        For Each f In {"ReportsAData.sql", "ReportsDData.sql"}
+            AttendanceFeeData.Execute(IO.File.ReadAllText(IO.Path.Combine(Site.Root, "tests", "CARE.Tests", f)).Replace("__T__", T))
+        Next
         Dim page = Site.GetPage("/ProviderPayment/" & screen & "/ShowCriteriaForm")
-        Assert.Contains("<option value=""2"" selected=""selected"">Detail summary</option>", page)
-        Dim pdf = Text.Encoding.ASCII.GetString(Site.FetchBytes(Site.Cookies, "/Reports/" & report & "/DisplayReport", criteria & "&ReportFormat=2"))
+        Dim form = Regex.Match(page, "<form method=""post"" action=""([^""]*)"">(.*?)</form>", RegexOptions.Singleline)
+        Dim fields As New List(Of String)
+        For Each m As Match In Regex.Matches(form.Groups(2).Value, "<input type=""(?:text|hidden)"" name=""([^""]*)""(?: value=""([^""]*)"")?|<select name=""([^""]*)""><option value=""([^""]*)""")
+            Dim name = m.Groups(1).Value & m.Groups(3).Value
+            Dim selected = Regex.Match(form.Groups(2).Value, "name=""" & name & """>.*?<option value=""([^""]*)"" selected")
+            fields.AddRange({name, If(name = criterion, value.Replace("{P}", AttendanceFeeData.Scalar("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = @p0", "Provider " & T).ToString()),
+                                   If(selected.Success, selected.Groups(1).Value, m.Groups(2).Value & m.Groups(4).Value))})
+        Next
+        Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, WebUtility.HtmlDecode(form.Groups(1).Value), SiteFixture.Form(fields.ToArray())))
         Assert.StartsWith("%PDF", pdf)
+        Assert.Contains("Kid" & T, pdf)
     End Sub
 End Class

@@ -10,6 +10,7 @@
         <label>Child <input type="text" name="ChildID" /></label>
         <input type="hidden" name="MethodOfPayment" value="0" /><input type="hidden" name="PayFamily" value="2" />
         <input type="hidden" name="fixedPayments" value="2" /><input type="hidden" name="OnHold" value="2" /><input type="hidden" name="SortBy" value="0" />
+        <label>Page break by provider <select name="ProviderPageBreak"><option value="false">No</option><option value="true">Yes</option></select></label>
         <input type="submit" value="Print" />
     </form>
 </asp:Content>
