@@ -1696,6 +1696,7 @@ $$;
 -- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
 -- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
 -- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
+-- With no certificate (0), the schedules in force on eff of the division, family, child and provider (0 for all).
 DO $$ BEGIN
     IF to_regtype('"rptdNOASchedule"') IS NULL THEN
         CREATE TYPE "rptdNOASchedule" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
@@ -1708,7 +1709,9 @@ DO $$ BEGIN
             "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean);
     END IF;
 END $$;
-CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision)
+DROP FUNCTION IF EXISTS "rptdNOA"(double precision);
+CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision, eff timestamp DEFAULT NULL, div double precision DEFAULT 0,
+    fam double precision DEFAULT 0, kid double precision DEFAULT 0, prov double precision DEFAULT 0)
 RETURNS SETOF "rptdNOASchedule"
 LANGUAGE sql STABLE AS $$
     SELECT t."CertificateID", cs."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."FirstName", c."LastName", c."BirthDate",
@@ -1720,8 +1723,11 @@ LANGUAGE sql STABLE AS $$
            a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State", a."ZipCode", a."Phone", a."FaxNumber",
            (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
            cs."WeeklyHoursRegular", cs."WeeklyHoursVacation", coalesce(t."Spanish", false)
-    FROM "tcertCertificate" t
-    JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID"
+    FROM (SELECT "CertificateID", "EffectiveDate", "CreationDate", "Notes", "Spanish" FROM "tcertCertificate" WHERE "CertificateID" = cert
+          UNION ALL SELECT 0, eff, NULL, NULL, NULL WHERE coalesce(cert, 0) = 0) t
+    JOIN (SELECT "CertificateID", "ScheduleID", "ChildID", "ProviderID", "StartDate", "StopDate", "Memo", "WeeklyHoursRegular", "WeeklyHoursVacation" FROM "tcertSchedule"
+          UNION ALL SELECT 0, "ScheduleID", "ChildID", "ProviderID", "StartDate", "StopDate", "Memo", "WeeklyHoursRegular", "WeeklyHoursVacation" FROM "tblSchedule"
+          WHERE eff IS NULL OR "StartDate" <= eff AND coalesce("StopDate", eff) >= eff) cs ON cs."CertificateID" = t."CertificateID"
     JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     JOIN "tblProvider" p ON p."ProviderID" = cs."ProviderID"
@@ -1730,7 +1736,8 @@ LANGUAGE sql STABLE AS $$
                        WHERE d."ScheduleID" = cs."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) g ON true
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
-    WHERE t."CertificateID" = cert
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid) AND (coalesce(prov, 0) = 0 OR p."ProviderID" = prov)
     ORDER BY p."ProviderName", c."LastName", c."FirstName", cs."ScheduleID"
 $$;
 
@@ -1961,7 +1968,9 @@ $$;
 -- J209, the certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
 -- provider type, the first agency, the specialist, the income record and family fee (the fee schedule of the family's size
 -- and income) on the effective date, the first fee, the certificate's signature and the first line (regular, else vacation).
-CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision)
+DROP FUNCTION IF EXISTS "rptdCertificateBase"(double precision);
+CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision, eff timestamp DEFAULT NULL, div double precision DEFAULT 0,
+    fam double precision DEFAULT 0, kid double precision DEFAULT 0, prov double precision DEFAULT 0)
 RETURNS TABLE (n "rptdNOASchedule", f "tblFamily", p "tblProvider", s "tblSchedule", ty "tlkpProviderType", a "tblAgency", sp "tlkpSpecialist",
                h "tblFamilyIncomeFeeHistory", "FTFee" numeric, "PTFee" numeric, "FeeRateTypeCode" text, fe "tblScheduleFee",
                ci "tcertCertificateImage", d1 "tblScheduleDetail")
@@ -1973,7 +1982,7 @@ LANGUAGE sql STABLE AS $$
            (SELECT x FROM "tcertCertificateImage" x WHERE x."CertificateID" = n."CertificateID" ORDER BY x."CertificateImageID" DESC LIMIT 1),
            (SELECT x FROM "tblScheduleDetail" x JOIN "rptdScheduleDays"(n."ScheduleID") d ON d."ScheduleDetailID" = x."ScheduleDetailID"
             ORDER BY d."Vacation", d."N" LIMIT 1)
-    FROM "rptdNOA"(cert) n
+    FROM "rptdNOA"(cert, eff, div, fam, kid, prov) n
     JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID" JOIN "tblSchedule" s ON s."ScheduleID" = n."ScheduleID"
     LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
     LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", n."EffectiveDate") h ON true
@@ -2043,7 +2052,7 @@ LANGUAGE sql STABLE AS $$
            (b.n)."ScheduleID", b."FTFee", b."PTFee", (b.h)."EffectiveDate", b."FeeRateTypeCode", (b.a)."Phone", (b.a)."Extension", (b.n)."ProviderAddress1",
            (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
            (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image"
-    FROM "rptdCertificateBase"("criCertificateID") b
+    FROM "rptdCertificateBase"("criCertificateID", "criEffectiveDate", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") b
     CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
