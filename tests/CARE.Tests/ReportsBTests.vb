@@ -149,13 +149,16 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub J125_AgencyLayoutsThatTheOptionsChoose()
+        Own() ' the bulk certificates (ZenvoTra) are saved
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
         Dim saved = "CertificateID=" & certificate & "&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1&CertificateType="
         Dim family = "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=1"
         Dim options = Sql("SELECT string_agg(""OptionName"" || '=' || ""OptionValue"", ',') FROM ""tlkpOption"" WHERE ""OptionName"" IN ('CertificateFormat', 'ProviderNOAFormat')")
         Try
-            ' CertificateFormat 3 DradaBex, 4 IxroTo, 5 ELRATIA; ProviderNOAFormat 5 MIVORIA (other rates), 7 GARNOBEX (children).
+            ' CertificateFormat 3 DradaBex, 4 IxroTo, 5 ELRATIA, 11 ZenvoTra (one a child: certificates in bulk); ProviderNOAFormat 5 MIVORIA (other rates), 7 GARNOBEX (children).
             For Each run In {"CertificateFormat=3:PrintFamilyCertificate:" & family & ":Program {T}|Kim Kid{T}|Payee {T}",
+                             "CertificateFormat=3:PrintFamilyCertificate:" & family.Replace("ReportFormat=1", "ReportFormat=2") & ":Kim Kid{T}|Pat Fam{T}|Payee {T}",
+                             "CertificateFormat=11:PrintFamilyCertificate:" & family.Replace("ReportFormat=1", "ReportFormat=2") & ":Kim Kid{T}",
                              "CertificateFormat=4:PrintCertificate:" & saved & "4:Kim Kid{T}|P{T}|Provider {T}",
                              "CertificateFormat=5:PrintFamilyCertificate:" & family & ":Kim Kid{T}|Care {T} Schedule",
                              "ProviderNOAFormat=5:PrintCertificate:" & saved & "0:Kim Kid{T}|Care {T}|50.0000",

@@ -1871,9 +1871,10 @@ $$;
 -- schedules that end on it) of the division, family, child and provider: a certificate each (with IncludeAllChildren,
 -- one for each family's children at a provider), saved as InsertCertificate saves one, in Spanish where the provider
 -- speaks Spanish; the certificates.
+DROP FUNCTION IF EXISTS "sinsCertificate_Bulk"(timestamp, integer, integer, integer, integer, smallint, smallint, integer, boolean);
 CREATE OR REPLACE FUNCTION "sinsCertificate_Bulk"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
-    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" smallint DEFAULT 0,
-    "criPrintAddress" smallint DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
+    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" integer DEFAULT 0,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
 RETURNS TABLE ("CertificateID" integer, "Spanish" boolean)
 LANGUAGE sql AS $$
     WITH s AS (
@@ -1886,7 +1887,7 @@ LANGUAGE sql AS $$
           AND CASE WHEN "criTypeID" = 1 THEN s."StopDate"::date = "criEffectiveDate"::date
                    ELSE s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate" END
         ORDER BY CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END, s."ScheduleID")
-    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID", "criPrintAddress", s."SpanishSpeaking", false,
+    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID"::smallint, "criPrintAddress"::smallint, s."SpanishSpeaking", false,
                                "criIncludeAllChildren", "criUserID"), s."SpanishSpeaking"
     FROM s ORDER BY s."ProviderName", s."LastName", s."FirstName"
 $$;
@@ -2015,6 +2016,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+DROP FUNCTION IF EXISTS "srptCertificate_Family_Dratarex"(double precision, double precision, double precision, double precision, timestamp, double precision,
+    double precision, double precision, double precision, double precision, double precision);
 CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT NULL,
     "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
@@ -2033,7 +2036,7 @@ RETURNS TABLE ("RegularPayActualEnrolled" text, "RegularWeekDay" text, "RegularS
                "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
                "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "AgencyPhone" text, "Extension" text, "ProviderAddress1" text,
                "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ParentFirstName" text,
-               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea)
+               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea, "FamilyFeeType" smallint, "ChildName" text, "ParentName" text)
 LANGUAGE sql STABLE AS $$
     SELECT CASE WHEN r."DayID" IS NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, r."WeekDay",
            r."StartTime", r."StopTime", r."Hours", r."RateType", r."FullTimeRate", r."PartTimeRate", r."Variable", v."WeekDay",
@@ -2051,7 +2054,7 @@ LANGUAGE sql STABLE AS $$
            (b.a)."ZipCode", (b.n)."SpecialistName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate",
            (b.n)."ScheduleID", b."FTFee", b."PTFee", (b.h)."EffectiveDate", b."FeeRateTypeCode", (b.a)."Phone", (b.a)."Extension", (b.n)."ProviderAddress1",
            (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
-           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image"
+           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image", coalesce((b.h)."FamilyFeeType", 0)::smallint, (b.n)."ChildName", (b.n)."FamilyName"
     FROM "rptdCertificateBase"("criCertificateID", "criEffectiveDate", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") b
     CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
