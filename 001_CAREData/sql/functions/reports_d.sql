@@ -1696,6 +1696,7 @@ $$;
 -- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
 -- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
 -- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
+-- With no certificate (0), the schedules in force on eff of the division, family, child and provider (0 for all).
 DO $$ BEGIN
     IF to_regtype('"rptdNOASchedule"') IS NULL THEN
         CREATE TYPE "rptdNOASchedule" AS ("CertificateID" integer, "ScheduleID" integer, "ChildID" integer, "ChildName" text, "ChildFirstName" text, "ChildLastName" text,
@@ -1708,7 +1709,9 @@ DO $$ BEGIN
             "AgencyPhone" text, "AgencyFaxNumber" text, "Image" bytea, "RegWeeklyHours" numeric, "VacWeeklyHours" numeric, "Spanish" boolean);
     END IF;
 END $$;
-CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision)
+DROP FUNCTION IF EXISTS "rptdNOA"(double precision);
+CREATE OR REPLACE FUNCTION "rptdNOA"(cert double precision, eff timestamp DEFAULT NULL, div double precision DEFAULT 0,
+    fam double precision DEFAULT 0, kid double precision DEFAULT 0, prov double precision DEFAULT 0)
 RETURNS SETOF "rptdNOASchedule"
 LANGUAGE sql STABLE AS $$
     SELECT t."CertificateID", cs."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."FirstName", c."LastName", c."BirthDate",
@@ -1720,8 +1723,11 @@ LANGUAGE sql STABLE AS $$
            a."AgencyName", concat_ws(' ', a."Address1", a."Address2"), a."City" || ', ' || a."State", a."ZipCode", a."Phone", a."FaxNumber",
            (SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1),
            cs."WeeklyHoursRegular", cs."WeeklyHoursVacation", coalesce(t."Spanish", false)
-    FROM "tcertCertificate" t
-    JOIN "tcertSchedule" cs ON cs."CertificateID" = t."CertificateID"
+    FROM (SELECT "CertificateID", "EffectiveDate", "CreationDate", "Notes", "Spanish" FROM "tcertCertificate" WHERE "CertificateID" = cert
+          UNION ALL SELECT 0, eff, NULL, NULL, NULL WHERE coalesce(cert, 0) = 0) t
+    JOIN (SELECT "CertificateID", "ScheduleID", "ChildID", "ProviderID", "StartDate", "StopDate", "Memo", "WeeklyHoursRegular", "WeeklyHoursVacation" FROM "tcertSchedule"
+          UNION ALL SELECT 0, "ScheduleID", "ChildID", "ProviderID", "StartDate", "StopDate", "Memo", "WeeklyHoursRegular", "WeeklyHoursVacation" FROM "tblSchedule"
+          WHERE eff IS NULL OR "StartDate" <= eff AND coalesce("StopDate", eff) >= eff) cs ON cs."CertificateID" = t."CertificateID"
     JOIN "tblChild" c ON c."ChildID" = cs."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     JOIN "tblProvider" p ON p."ProviderID" = cs."ProviderID"
@@ -1730,7 +1736,8 @@ LANGUAGE sql STABLE AS $$
                        WHERE d."ScheduleID" = cs."ScheduleID" ORDER BY d."ScheduleDetailID" LIMIT 1) g ON true
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
-    WHERE t."CertificateID" = cert
+    WHERE (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(fam, 0) = 0 OR f."FamilyID" = fam)
+      AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid) AND (coalesce(prov, 0) = 0 OR p."ProviderID" = prov)
     ORDER BY p."ProviderName", c."LastName", c."FirstName", cs."ScheduleID"
 $$;
 
@@ -1864,9 +1871,10 @@ $$;
 -- schedules that end on it) of the division, family, child and provider: a certificate each (with IncludeAllChildren,
 -- one for each family's children at a provider), saved as InsertCertificate saves one, in Spanish where the provider
 -- speaks Spanish; the certificates.
+DROP FUNCTION IF EXISTS "sinsCertificate_Bulk"(timestamp, integer, integer, integer, integer, smallint, smallint, integer, boolean);
 CREATE OR REPLACE FUNCTION "sinsCertificate_Bulk"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
-    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" smallint DEFAULT 0,
-    "criPrintAddress" smallint DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
+    "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criTypeID" integer DEFAULT 0,
+    "criPrintAddress" integer DEFAULT 1, "criUserID" integer DEFAULT NULL, "criIncludeAllChildren" boolean DEFAULT false)
 RETURNS TABLE ("CertificateID" integer, "Spanish" boolean)
 LANGUAGE sql AS $$
     WITH s AS (
@@ -1879,7 +1887,7 @@ LANGUAGE sql AS $$
           AND CASE WHEN "criTypeID" = 1 THEN s."StopDate"::date = "criEffectiveDate"::date
                    ELSE s."StartDate" <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate" END
         ORDER BY CASE WHEN "criIncludeAllChildren" THEN s."ProviderID" END, CASE WHEN "criIncludeAllChildren" THEN c."FamilyID" ELSE s."ScheduleID" END, s."ScheduleID")
-    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID", "criPrintAddress", s."SpanishSpeaking", false,
+    SELECT "InsertCertificate"(s."ScheduleID", localtimestamp, "criEffectiveDate", true, NULL, "criTypeID"::smallint, "criPrintAddress"::smallint, s."SpanishSpeaking", false,
                                "criIncludeAllChildren", "criUserID"), s."SpanishSpeaking"
     FROM s ORDER BY s."ProviderName", s."LastName", s."FirstName"
 $$;
@@ -1961,7 +1969,9 @@ $$;
 -- J209, the certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
 -- provider type, the first agency, the specialist, the income record and family fee (the fee schedule of the family's size
 -- and income) on the effective date, the first fee, the certificate's signature and the first line (regular, else vacation).
-CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision)
+DROP FUNCTION IF EXISTS "rptdCertificateBase"(double precision);
+CREATE OR REPLACE FUNCTION "rptdCertificateBase"(cert double precision, eff timestamp DEFAULT NULL, div double precision DEFAULT 0,
+    fam double precision DEFAULT 0, kid double precision DEFAULT 0, prov double precision DEFAULT 0)
 RETURNS TABLE (n "rptdNOASchedule", f "tblFamily", p "tblProvider", s "tblSchedule", ty "tlkpProviderType", a "tblAgency", sp "tlkpSpecialist",
                h "tblFamilyIncomeFeeHistory", "FTFee" numeric, "PTFee" numeric, "FeeRateTypeCode" text, fe "tblScheduleFee",
                ci "tcertCertificateImage", d1 "tblScheduleDetail")
@@ -1973,7 +1983,7 @@ LANGUAGE sql STABLE AS $$
            (SELECT x FROM "tcertCertificateImage" x WHERE x."CertificateID" = n."CertificateID" ORDER BY x."CertificateImageID" DESC LIMIT 1),
            (SELECT x FROM "tblScheduleDetail" x JOIN "rptdScheduleDays"(n."ScheduleID") d ON d."ScheduleDetailID" = x."ScheduleDetailID"
             ORDER BY d."Vacation", d."N" LIMIT 1)
-    FROM "rptdNOA"(cert) n
+    FROM "rptdNOA"(cert, eff, div, fam, kid, prov) n
     JOIN "tblFamily" f ON f."FamilyID" = n."FamilyID" JOIN "tblProvider" p ON p."ProviderID" = n."ProviderID" JOIN "tblSchedule" s ON s."ScheduleID" = n."ScheduleID"
     LEFT JOIN "tlkpProviderType" ty ON ty."ProviderTypeID" = p."ProviderTypeID"
     LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", n."EffectiveDate") h ON true
@@ -2006,6 +2016,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+DROP FUNCTION IF EXISTS "srptCertificate_Family_Dratarex"(double precision, double precision, double precision, double precision, timestamp, double precision,
+    double precision, double precision, double precision, double precision, double precision);
 CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criPrintAddress" double precision DEFAULT NULL,
     "criReportFormat" double precision DEFAULT NULL, "criCalledFrom" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
@@ -2024,7 +2036,7 @@ RETURNS TABLE ("RegularPayActualEnrolled" text, "RegularWeekDay" text, "RegularS
                "StartDate" timestamp, "StopDate" timestamp, "ScheduleID" integer, "FullTimeFee" numeric, "PartTimeFee" numeric,
                "FamilyFeeEffectiveDate" timestamp, "FeeRateType" text, "AgencyPhone" text, "Extension" text, "ProviderAddress1" text,
                "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "ParentFirstName" text,
-               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea)
+               "ParentLastName" text, "FirstName" text, "LastName" text, "Image" bytea, "FamilyFeeType" smallint, "ChildName" text, "ParentName" text)
 LANGUAGE sql STABLE AS $$
     SELECT CASE WHEN r."DayID" IS NULL THEN NULL WHEN (b.s)."PayActual" THEN 'Actual' WHEN (b.s)."PayEnrolled" THEN 'Enrolled' END, r."WeekDay",
            r."StartTime", r."StopTime", r."Hours", r."RateType", r."FullTimeRate", r."PartTimeRate", r."Variable", v."WeekDay",
@@ -2042,8 +2054,8 @@ LANGUAGE sql STABLE AS $$
            (b.a)."ZipCode", (b.n)."SpecialistName", concat_ws(' ', (b.f)."Address1", (b.f)."Address2"), (b.n)."FamilyID", (b.n)."StartDate", (b.n)."StopDate",
            (b.n)."ScheduleID", b."FTFee", b."PTFee", (b.h)."EffectiveDate", b."FeeRateTypeCode", (b.a)."Phone", (b.a)."Extension", (b.n)."ProviderAddress1",
            (b.n)."ProviderAddress2", (b.n)."ProviderCity", (b.n)."ProviderState", (b.n)."ProviderZipCode", (b.f)."PrimaryFirstName", (b.f)."PrimaryLastName",
-           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image"
-    FROM "rptdCertificateBase"("criCertificateID") b
+           (b.n)."ChildFirstName", (b.n)."ChildLastName", (b.n)."Image", coalesce((b.h)."FamilyFeeType", 0)::smallint, (b.n)."ChildName", (b.n)."FamilyName"
+    FROM "rptdCertificateBase"("criCertificateID", "criEffectiveDate", "criDivisionID", "criFamilyID", "criChildID", "criProviderID") b
     CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
