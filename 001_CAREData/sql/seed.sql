@@ -547,3 +547,6 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
     SELECT c."ObjectControlID", p."PropertyID", 'False', false FROM "tlkpObjectControl" c JOIN "tlkpObject" o ON o."ObjectID" = c."ObjectID", "tlkpProperty" p
     WHERE o."ObjectName" = 'frmFamilyNOAEdit' AND c."CARENETControlName" = 'PrintFirstPageOnly' AND p."PropertyName" = 'DefaultValue'
       AND NOT EXISTS (SELECT 1 FROM "tlnkObjectControlProperty" x WHERE x."ObjectControlID" = c."ObjectControlID" AND x."PropertyID" = p."PropertyID");
+-- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');

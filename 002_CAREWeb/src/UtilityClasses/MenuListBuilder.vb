@@ -74,7 +74,7 @@ Public Class MenuListBuilder
         ' empty, leaving the area out would produce a link outside that area.
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 29, .Name = "Attendance Sheets", .URL = helper.Action("Index", "AttendanceSheetReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 2, .Name = "Audit Log", .URL = helper.Action("Index", "AuditLogReport", New With {.Area = "Reports"})})
-        caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 11, .Name = "CalWORKs Expiration", .URL = helper.Action("Index", "CalWorksExpirationReport", New With {.Area = "Reports"})})
+        caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 11, .Name = "CalWORKs Expiration", .URL = helper.Action("Index", "CalWORKsExpirationReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 3, .Name = "Caseload", .URL = helper.Action("Index", "CaseloadReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 4, .Name = "Certificate", .URL = helper.Action("Index", "CertificateReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 5, .Name = "Certificate Status", .URL = helper.Action("Index", "CertificateStatusReport", New With {.Area = "Reports"})})
@@ -102,7 +102,7 @@ Public Class MenuListBuilder
         ' 777-range values recur across groups. Anything that looks an entry up by ID alone gets
         ' the first match.
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 30, .Name = "Rank Data Export", .URL = helper.Action("Index", "RankReport", New With {.Area = "Reports"})})
-        caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 772, .Name = "Provider Enrollment Count", .URL = helper.Action("Index", "ProviderEnrollmentCountReport", New With {.Area = "Reports"})})
+        caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 772, .Name = "Provider Enrollment Count", .URL = helper.Action("Index", "providerEnrollmentCountReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 31, .Name = "Demographic Data Export", .URL = helper.Action("Index", "DemographicDataExportReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 777, .Name = "Restricted Right Report", .URL = helper.Action("Index", "RestrictedRightsReport", New With {.Area = "Reports"})})
         caseMgmtGroup.Reports.Add(New ReportInfo() With {.ID = 776, .Name = "Security Object Comparison Report", .URL = helper.Action("Index", "SecurityObjectComparisonReport", New With {.Area = "Reports"})})
@@ -181,7 +181,7 @@ Public Class MenuListBuilder
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 331, .Name = "1099 MISC", .URL = helper.Action("Index", "_1099MISCReport", New With {.Area = "Reports"})})
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 779, .Name = "1099 NEC", .URL = helper.Action("Index", "_1099NECReport", New With {.Area = "Reports"})})
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 332, .Name = "ACF-700", .URL = helper.Action("Index", "ACF700Report", New With {.Area = "Reports"})})
-        governmentGroup.Reports.Add(New ReportInfo() With {.ID = 333, .Name = "CalWORKs Caseload", .URL = helper.Action("Index", "CalWorksCaseloadReport", New With {.Area = "Reports"})})
+        governmentGroup.Reports.Add(New ReportInfo() With {.ID = 333, .Name = "CalWORKs Caseload", .URL = helper.Action("Index", "CalWORKsCaseloadReport", New With {.Area = "Reports"})})
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 334, .Name = "CD-9608", .URL = helper.Action("Index", "CD9608Report", New With {.Area = "Reports"})})
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 335, .Name = "CD-9608B", .URL = helper.Action("Index", "CD9608BReport", New With {.Area = "Reports"})})
         governmentGroup.Reports.Add(New ReportInfo() With {.ID = 336, .Name = "Independent Contractors", .URL = helper.Action("Index", "IndependentContractorReport", New With {.Area = "Reports"})})
