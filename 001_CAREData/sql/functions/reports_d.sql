@@ -982,6 +982,24 @@ RETURNS TABLE ("GrandTotals" numeric, "ProviderCount" bigint) LANGUAGE sql STABL
                      "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
 $$;
 
+-- The pre-voucher by control number (the voucher history's control-number layout): each control number's total, on the
+-- voucher date to come, else the day it was first queued.
+CREATE OR REPLACE FUNCTION "srptPreVoucherSummary"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("BatchDate" timestamp, "ControlNumber" text, "Total" numeric) LANGUAGE sql STABLE AS $$
+    SELECT coalesce("criVoucherDate", min(q."QueueSubmissionDate")), q."ControlNumber", sum(q."Total")
+    FROM "rptdQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo", "criDateSubmittedFrom",
+                     "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+                     "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold") q
+    GROUP BY q."ControlNumber" ORDER BY q."ControlNumber"
+$$;
+
 -- Queued payments that would duplicate a payment made already: the same child and provider, dates that overlap a
 -- payment of the ledger that is not void, with that payment's batch and voucher.
 CREATE OR REPLACE FUNCTION "srptProviderPaymentQueue_DuplicatePayment"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,

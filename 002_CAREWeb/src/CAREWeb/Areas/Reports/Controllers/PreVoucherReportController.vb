@@ -235,6 +235,7 @@ Public Class PreVoucherReportController
         ' ProviderPageBreak is passed as posted, not through GetCheckboxValue.
         Parameters.Add(New SqlParameter("_ProviderPageBreak", form("ProviderPageBreak")))
         Parameters.Add(New SqlParameter("_ControlNumberPageBreak", Utilities.GetCheckboxValue(form("ControlNumberPageBreak"))))
+        Parameters.Add(New SqlParameter("_ShowCriteria", Utilities.GetCheckboxValue(form("ShowCriteria"))))
 
         CriteriaData = form
         Me.Parameters = SetCriteria(form).ToArray
