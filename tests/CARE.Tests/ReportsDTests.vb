@@ -186,6 +186,7 @@ Public Class ReportsDTests
     <Theory>
     <InlineData("DisplayReport", "&ReportFormat=1", "Payee {T}|Kid{T}, Kim|CASE{T}|Sam Spec{T}|300.0000")>
     <InlineData("DisplayReport", "&ReportFormat=3", "Payee {T}|Kid{T}, Kim|Q{T}|60.0000")>
+    <InlineData("DisplayReport", "&ReportFormat=4", "Q{T}|300.0000")>
     <InlineData("DisplayReport", "&ReportFormat=5", "300.0000|1")>
     <InlineData("DisplayPreVoucherDuplicateReport", "", "Provider {T}|Kid{T}, Kim|7002|3/1/2026")>
     <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|MISSING")>
