@@ -766,6 +766,15 @@ LANGUAGE sql AS $$
     RETURNING "FamilyNotesID"
 $$;
 
+-- The NOA template that an income record's notice takes when none is chosen (FamilyIncomeFeeHistory/GenerateNOA,
+-- the child program and schedule screens): the first of the templates NOATemplateList offers the family.
+CREATE OR REPLACE FUNCTION "GetNOATemplateID"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criNOACategoryCode" text DEFAULT NULL)
+RETURNS smallint
+LANGUAGE sql STABLE AS $$
+    SELECT t."NOATemplateID" FROM "NOATemplateList"("criFamilyID", "criEffectiveDate", "criNOACategoryCode") t LIMIT 1
+$$;
+
 -- An income record's fee line: its subsidy income total (from its income lines), size and the fee bracket that total
 -- reaches in the family's schedule on its fee date (none when it reaches no bracket).
 CREATE OR REPLACE FUNCTION "cf_IncomeFeeBracket"("criIncomeFeeID" integer)
@@ -1214,6 +1223,15 @@ RETURNS void LANGUAGE sql AS $$
     FROM "tlnkFamilyNOA" a WHERE a."FamilyNOAID" = "criFamilyNOAID"
 $$;
 
+-- A case note sent to the family as a text (FamilyCaseNote Create/Update with SendMessage): queued for the family on the
+-- SMS screen's send list (object type 0, a family) and marked sent today.
+CREATE OR REPLACE FUNCTION "spSendNoteAsMessage"("crifamilyNoteID" integer DEFAULT NULL)
+RETURNS void LANGUAGE sql AS $$
+    INSERT INTO "tblSMSSend" ("ObjectTypeID", "ObjectID", "Message", "UserID", "SendDate")
+    SELECT 0, n."FamilyID", n."Notes", coalesce(n."UpdateUserID", n."EntryUserID"), localtimestamp FROM "tlnkFamilyNotes" n WHERE n."FamilyNotesID" = "crifamilyNoteID";
+    UPDATE "tlnkFamilyNotes" SET "LastSentDate" = localtimestamp WHERE "FamilyNotesID" = "crifamilyNoteID";
+$$;
+
 -- A payment plan voided (FamilyPaymentPlan/Delete): the plan and its ledger lines (the balances it moved and its monthly
 -- payments, reference PP<plan>) are voided, so the invoices owe again what they owed. Result 1 when voided, 0 when the
 -- plan was missing or void already.
@@ -1228,4 +1246,25 @@ BEGIN
 END
 $$;
 
+-- The provider's or participant's other documents of a TALREVAN ST1-10A checklist (FamilyNOA/DisplayActionForm and
+-- its document selectors): those linked to the notice (criAssigned 1) or not yet linked (0). kind: Provider or Participant.
+CREATE OR REPLACE FUNCTION "cf_ST110ADocuments"(kind text, noa integer, assigned smallint) RETURNS SETOF record
+LANGUAGE plpgsql STABLE AS $$
+BEGIN
+    RETURN QUERY EXECUTE format('SELECT d.* FROM %I d WHERE EXISTS (SELECT 1 FROM %I l WHERE l."FamilyNOAID" = $1 AND l.%3$I = d.%3$I) = ($2 = 1) ORDER BY 2, 1',
+        'tlkp' || kind || 'OtherDocuments_ST110A', 'tlnkFamilyNOA' || kind || 'OtherDocuments_ST110A', kind || 'OtherDocumentsID') USING noa, coalesce(assigned, 0);
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ProviderOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpProviderOtherDocuments_ST110A" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "cf_ST110ADocuments"('Provider', "criFamilyNOAID", "criAssigned")
+        AS d("ProviderOtherDocumentsID" integer, "ProviderOtherDocumentsCode" text, "ProviderOtherDocuments" text, "ProviderOtherDocumentsSpanish" text)
+$$;
+
+CREATE OR REPLACE FUNCTION "ParticipantOtherDocuments_ST110A_RequiredDocuments"("criFamilyNOAID" integer DEFAULT NULL, "criAssigned" smallint DEFAULT NULL)
+RETURNS SETOF "tlkpParticipantOtherDocuments_ST110A" LANGUAGE sql STABLE AS $$
+    SELECT * FROM "cf_ST110ADocuments"('Participant', "criFamilyNOAID", "criAssigned")
+        AS d("ParticipantOtherDocumentsID" integer, "ParticipantOtherDocumentsCode" text, "ParticipantOtherDocuments" text, "ParticipantOtherDocumentsSpanish" text)
+$$;
 RESET check_function_bodies;
