@@ -616,6 +616,24 @@ Public Class FamilyScreenTests
         Assert.Equal("E-List need 1", Sql("SELECT ""NeedStatus"" || ' ' || ""FamilyMemberID"" FROM ""tlnkFamilyNeedStatus"" JOIN ""tlkpNeedStatus"" USING (""NeedStatusID"") WHERE ""FamilyID"" = " & id))
     End Sub
 
+    ''' <summary>The CARE records import: a provider (HP1, its type by code) and a schedule for a child of this system
+    ''' (HS1, the provider by its source ID) make the provider, its source ID kept, and the child's schedule with its line
+    ''' and days of care.</summary>
+    <Fact>
+    Public Sub CareRecordsImportAddsTheProviderAndTheSchedule()
+        Dim code = TestData.UniqueText(), source = CInt(Sql("SELECT 100000000 + (random() * 1e9)::int"))
+        Dim id = AddFamily("Imp" & code)
+        Sql("INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Import type', '" & code & "', false);
+             INSERT INTO ""tblChild"" (""FamilyID"", ""ChildUniqueIdentifier"", ""FirstName"", ""ConcurrentCare"", ""FosterChild"", ""Exclude9600"", ""LOA"", ""GuardianChild"", ""CD9608OnFile"", ""ExcludeFromFoodProgram"", ""EntryDate"")
+             VALUES (" & id & ", 'C" & code & "', 'Kid', false, false, false, false, false, false, false, now())")
+        Dim file = "HP1," & source & "," & code & ",Imported " & code & vbCrLf &
+                   "HS1,S" & code & ",C" & code & "," & source & ",01/01/2026,12/31/2026,True" & New String(","c, 15) & "True,,True" & New String(","c, 7) & "01/01/2026 08:00,01/01/2026 12:00,4" & vbCrLf
+        PostFile("/CaseManagement/UpdateImportCARERecords", "FileLocation", file, "Export", "false")
+        Dim provider = CInt(Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""DataTransferID"" = " & source & " AND ""ProviderName"" = 'Imported " & code & "'"))
+        Assert.Equal("Import type", Sql("SELECT ""ProviderType"" FROM ""tblProvider"" JOIN ""tlkpProviderType"" USING (""ProviderTypeID"") WHERE ""ProviderID"" = " & provider))
+        Assert.Equal(provider & " True 2026-01-01 4.0000 2,4", Sql("SELECT concat_ws(' ', s.""ProviderID"", initcap(s.""PrimaryProvider""::text), s.""StartDate""::date, d.""Hours"", (SELECT string_agg(""DayID""::text, ',' ORDER BY ""DayID"") FROM ""tlnkScheduleDetailDay"" WHERE ""ScheduleDetailID"" = d.""ScheduleDetailID"")) FROM ""tblSchedule"" s JOIN ""tblScheduleDetail"" d USING (""ScheduleID"") JOIN ""tblChild"" c USING (""ChildID"") WHERE c.""FamilyID"" = " & id & " AND s.""ScheduleUniqueID"" = 'S" & code & "'"))
+    End Sub
+
     ''' <summary>The case notes search lists the notes holding every term of its query; a note copied into a provider's log,
     ''' and a provider log note copied back into the family's notes.</summary>
     <Fact>

@@ -1141,6 +1141,110 @@ BEGIN
 END
 $$;
 
+-- ImportTmpProvider adds each staged provider not yet imported (none holds its ProviderID as DataTransferID) as a
+-- provider (category 1), keyed by the database, its source ID kept in DataTransferID; ImportTmpProviderRelatedData
+-- adds the staged classrooms (those not on the provider yet), log notes and non-operational days to the provider of
+-- that source ID; ImportTmpSchedule adds each staged schedule not yet imported (by ScheduleUniqueID) to its child
+-- (ChildUniqueIdentifier) at its provider (by source ID, else by ID), one line a staged row with its days of care.
+CREATE OR REPLACE FUNCTION "cf_ImportedProviderID"(src integer) RETURNS integer LANGUAGE sql STABLE AS $$
+    SELECT coalesce((SELECT min(p."ProviderID") FROM "tblProvider" p WHERE p."DataTransferID" = src),
+                    (SELECT p."ProviderID" FROM "tblProvider" p WHERE p."ProviderID" = src))
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpProvider"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblProvider" ("DataTransferID", "ProviderTypeID", "ProviderCategory", "ProviderName", "Address1", "Address2", "City", "State",
+        "ZipCode", "MailAddress1", "MailAddress2", "MailCity", "MailState", "MailZipCode", "Phone", "Extension", "CellPhone", "Fax", "Email",
+        "ProviderAPID", "TaxID", "VacationsAllowed", "TermNotices", "HoldPayments", "AbsenceCharge", "FCCNetwork", "Relative", "Contact",
+        "PayeeName", "Denied", "DenialDate", "ContractDate", "Description", "ProviderClassificationID", "SpanishSpeaking", "Paperless",
+        "SecondaryProviderID", "TrustlineApproval", "AgencyOwnedCenter", "MaximumEnrollment", "NativeLanguageID", "RateBookID", "Purge",
+        "DatePacketGiven", "CaseNumber", "ServiceStartDate", "ServiceStopDate", "ICReport", "DateUpdated", "HoursFrom", "HoursTo",
+        "HoursMonday", "HoursTuesday", "HoursWednesday", "HoursThursday", "HoursFriday", "HoursSaturday", "HoursSunday", "HoursFlex",
+        "Hours24", "NonTraditionalHours", "SchoolAgeOption", "AgesFrom", "AgesFromMonths", "AgesTo", "AgesToMonths", "ReasonClosed",
+        "LicCapInf", "LicenseNoInfant", "LicCapPS", "LicenseNoPreSchool", "LicCapSA", "LicenseNoSchool", "LicCapFCC", "LicenseNoFCC",
+        "LicenseDate", "DirectDeposit", "DirectDepositStartDate", "DirectDepositStopDate", "DirectDepositAccountTypeID", "BankTransitNumber",
+        "BankAccountNumber", "InHomeCare", "SectarianCare", "RMRDescriptionID", "LimitPrograms", "InitialSave", "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."ProviderID") t."ProviderID", nullif(t."ProviderTypeID", 0), 1, t."ProviderName", t."Address1", t."Address2", t."City",
+        t."State", t."ZipCode", t."MailAddress1", t."MailAddress2", t."MailCity", t."MailState", t."MailZipCode", t."Phone", t."Extension",
+        t."CellPhone", t."Fax", t."Email", t."ProviderAPID", t."TaxID", t."VacationsAllowed", t."TermNotices", coalesce(t."HoldPayments", false),
+        coalesce(t."AbsenceCharge", false), coalesce(t."FCCNetwork", false), coalesce(t."Relative", false), t."Contact", t."PayeeName",
+        coalesce(t."Denied", false), t."DenialDate", t."ContractDate", t."Description", nullif(t."ProviderClassificationID", 0),
+        coalesce(t."SpanishSpeaking", false), false, t."SecondaryProviderID", false, coalesce(t."AgencyOwnedCenter", false), t."MaximumEnrollment",
+        nullif(t."NativeLanguageID", 0), nullif(t."RateBookID", 0), coalesce(t."Purge", false), t."DatePacketGiven", t."CaseNumber",
+        t."ServiceStartDate", t."ServiceStopDate", coalesce(t."ICReport", false), t."DateUpdated", t."HoursFrom", t."HoursTo", t."HoursMonday",
+        t."HoursTuesday", t."HoursWednesday", t."HoursThursday", t."HoursFriday", t."HoursSaturday", t."HoursSunday", t."HoursFlex", t."Hours24",
+        t."NonTraditionalHours", t."SchoolAgeOption", t."AgesFrom", t."AgesFromMonths", t."AgesTo", t."AgesToMonths", t."ReasonClosed",
+        t."LicCapInf", t."LicenseNoInfant", t."LicCapPS", t."LicenseNoPreSchool", t."LicCapSA", t."LicenseNoSchool", t."LicCapFCC",
+        t."LicenseNoFCC", t."LicenseDate", t."DirectDeposit", t."DirectDepositStartDate", t."DirectDepositStopDate",
+        nullif(t."DirectDepositAccountTypeID", 0), t."BankTransitNumber", t."BankAccountNumber", t."InHomeCare", t."SectarianCare",
+        coalesce((SELECT min(r."RMRDescriptionID") FROM "tlkpRMRDescription" r), 0), 0, true, "criUserID", localtimestamp
+    FROM "timpProvider" t
+    WHERE NOT EXISTS (SELECT 1 FROM "tblProvider" p WHERE p."DataTransferID" = t."ProviderID")
+    ORDER BY t."ProviderID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+    RETURN n;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpProviderRelatedData"() RETURNS integer LANGUAGE plpgsql AS $$
+BEGIN
+    INSERT INTO "tblClassroom" ("ProviderID", "ClassName", "RoomNumber", "MentalHealthCare", "EntryDate")
+        SELECT DISTINCT p.id, t."Classname", t."RoomNumber", false, localtimestamp
+        FROM "timpClassroom" t CROSS JOIN LATERAL (SELECT "cf_ImportedProviderID"(t."ProviderID") AS id) p
+        WHERE p.id IS NOT NULL AND NOT EXISTS (SELECT 1 FROM "tblClassroom" c WHERE c."ProviderID" = p.id
+            AND c."ClassName" IS NOT DISTINCT FROM t."Classname" AND c."RoomNumber" IS NOT DISTINCT FROM t."RoomNumber");
+    INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "Viewed", "EntryDate")
+        SELECT "spGetNextID"('ProviderLogID'::text), p.id, t."LogDate", t."LogNotes", false, localtimestamp
+        FROM "timpProviderLog" t CROSS JOIN LATERAL (SELECT "cf_ImportedProviderID"(t."ProviderID") AS id) p WHERE p.id IS NOT NULL;
+    INSERT INTO "tlnkProviderNonOperationalDays" ("ProviderID", "ClassroomID", "NonOperationalDate", "NonOperationalPay", "EntryDate")
+        SELECT p.id, (SELECT min(c."ClassroomID") FROM "tblClassroom" c WHERE c."ProviderID" = p.id AND c."ClassName" = t."ClassName"
+                      AND c."RoomNumber" IS NOT DISTINCT FROM t."RoomNumber"), t."NonOperationalDate", t."NonOperationalPay", localtimestamp
+        FROM "timpProviderNonOperationalDays" t CROSS JOIN LATERAL (SELECT "cf_ImportedProviderID"(t."ProviderID") AS id) p WHERE p.id IS NOT NULL;
+    RETURN 0;
+END
+$$;
+
+CREATE OR REPLACE FUNCTION "ImportTmpSchedule"("criUserID" integer DEFAULT NULL) RETURNS integer LANGUAGE plpgsql AS $$
+DECLARE n integer;
+BEGIN
+    INSERT INTO "tblSchedule" ("ChildID", "ProviderID", "StartDate", "StopDate", "PrimaryProvider", "IncludeInProjection", "IncludeInFamilyFee",
+        "PayFamily", "Related", "SiblingDiscount", "PayActual", "PayEnrolled", "Premium", "SpecialNeedsRMRMultiplier", "UseCurrentDate",
+        "ClassroomID", "ScheduleUniqueID", "ChildUniqueID", "AgeGroupID", "EntryUserID", "EntryDate")
+    SELECT DISTINCT ON (t."ScheduleUniqueID") c."ChildID", p.id, t."StartDate", t."StopDate", coalesce(t."PrimaryProvider", false),
+        coalesce(t."IncludeInProjection", false), coalesce(t."IncludeInFamilyFee", false), coalesce(t."PayFamily", false), coalesce(t."Related", false),
+        coalesce(t."SiblingDiscount", false), coalesce(t."PayActual", false), coalesce(t."PayEnrolled", false), coalesce(t."Premium", false),
+        coalesce(t."SpecialNeedsRMRMultiplier", false), false,
+        (SELECT min(r."ClassroomID") FROM "tblClassroom" r WHERE r."ProviderID" = p.id AND r."ClassName" = t."Classname"
+            AND r."RoomNumber" IS NOT DISTINCT FROM t."RoomNumber"),
+        t."ScheduleUniqueID", t."ChildUniqueID", coalesce((SELECT min(a."AgeGroupID") FROM "tlkpAgeGroup" a), 0), "criUserID", localtimestamp
+    FROM "timpSchedule" t JOIN "tblChild" c ON c."ChildUniqueIdentifier" = t."ChildUniqueID"
+    CROSS JOIN LATERAL (SELECT "cf_ImportedProviderID"(t."ProviderID") AS id) p
+    WHERE p.id IS NOT NULL AND NOT EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ScheduleUniqueID" = t."ScheduleUniqueID")
+    ORDER BY t."ScheduleUniqueID", t."ID";
+    GET DIAGNOSTICS n = ROW_COUNT;
+
+    WITH d AS (
+        INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "Variable", "StartTime", "StopTime", "Hours", "WeeklyHours", "Evening",
+            "Weekend", "RateTypeID", "FullTimeRate", "PartTimeRate", "ProgramID", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
+        SELECT s."ScheduleID", (SELECT pt."PaymentTypeID" FROM "tlkpPaymentType" pt ORDER BY pt."PaymentTypeCode", pt."PaymentTypeID" LIMIT 1),
+            coalesce(t."Variable", false), t."StartTime", t."StopTime", t."Hours", t."WeeklyHours", false, false,
+            nullif(t."RateTypeID", 0), t."FullTimeRate", t."PartTimeRate", CASE WHEN trim(t."ProgramID") ~ '^\d+$' THEN trim(t."ProgramID")::integer END,
+            false, false, false, false, coalesce(t."FixedFee", false)
+        FROM "timpSchedule" t JOIN "tblSchedule" s ON s."ScheduleUniqueID" = t."ScheduleUniqueID"
+        WHERE NOT EXISTS (SELECT 1 FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID")
+        RETURNING "ScheduleDetailID", "ScheduleID", "StartTime", "StopTime", "Hours", "Variable")
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
+        SELECT DISTINCT d."ScheduleDetailID", w.day FROM d
+        JOIN "tblSchedule" s ON s."ScheduleID" = d."ScheduleID"
+        JOIN "timpSchedule" t ON t."ScheduleUniqueID" = s."ScheduleUniqueID" AND t."StartTime" IS NOT DISTINCT FROM d."StartTime"
+             AND t."StopTime" IS NOT DISTINCT FROM d."StopTime" AND t."Hours" IS NOT DISTINCT FROM d."Hours"
+        CROSS JOIN LATERAL unnest(ARRAY[1, 2, 3, 4, 5, 6, 7], ARRAY[t."Sunday", t."Monday", t."Tuesday", t."Wednesday", t."Thursday", t."Friday", t."Saturday"]) AS w(day, on_day)
+        WHERE w.on_day;
+    RETURN n;
+END
+$$;
+
 -- A child's emergency contact that is one of its family's parents (ChildEmergencyContact/Update of the rows -2, the
 -- primary parent, parent type 1, and -1, the secondary, 2): its phones are the parent's on the family record.
 CREATE OR REPLACE FUNCTION "UpdateFamilyEmergenecyContact"("criChildID" integer DEFAULT NULL, "criParenttypeID" integer DEFAULT NULL,
