@@ -651,6 +651,7 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
         Assert.Contains("from provider", Site.GetPage(search & "provider,"))
         Dim message = "Please call " & TestData.UniqueText()
+        Assert.Contains("name=""SendMessage""", Site.GetPage("/CaseManagement/FamilyCaseNote/Add?parentId=" & id))
         Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", message, "SendMessage", "true")
         Assert.Equal(message, Sql("SELECT ""Message"" FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = " & id))
     End Sub

@@ -11,6 +11,8 @@
             Loop
             If record Is Nothing AndAlso t IsNot Nothing Then record = Activator.CreateInstance(t.GetGenericArguments()(0))
             Html.RenderPartial("_Fields", record)
+            ' A screen's fields that its form posts beside the record's own (its folder's _MoreFields).
+            If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields")
         %>
         <input type="submit" value="Save" />
     </form>

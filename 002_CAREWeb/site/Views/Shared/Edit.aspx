@@ -2,7 +2,8 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Edit <%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
     <form method="post" action="<%= Url.Action("Update", New With {.id = ViewContext.RouteData.Values("id"), .parentId = ViewData("parentId")}) %>">
-        <% Html.RenderPartial("_Fields", Model) %>
+        <% Html.RenderPartial("_Fields", Model)
+           If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields") %>
         <input type="submit" value="Save" />
     </form>
     <% Html.RenderPartial("_BackLink") %>
