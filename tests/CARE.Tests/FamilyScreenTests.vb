@@ -132,8 +132,10 @@ Public Class FamilyScreenTests
     <InlineData("CaseNotes", "/CaseManagement/FamilyCaseNote/", "Notes", "NotesDate|01/01/2026")>
     <InlineData("Employment", "/CaseManagement/FamilyEmployment/", "CompanyName", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
     <InlineData("School", "/CaseManagement/FamilySchool/", "Name", "ParentType|1|StartDate|01/01/2026|ZipCode|")>
+    <InlineData("Contact", "/CaseManagement/FamilyContact/", "Extension", "ParentTypeID|1|ContactTypeID|1|Detail|(555) 123-4567")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
         Dim screen = String.Format(path, id)
         Dim marker = "m" & TestData.UniqueText()
@@ -674,4 +676,24 @@ Public Class FamilyScreenTests
             Return reader.ReadToEnd()
         End Using
     End Function
+
+    ''' <summary>An employment's page lists its contacts and week schedules (under the employment's ID): a contact added
+    ''' from its link is changed; a schedule left with no weekly hours is removed by ValidateEmploymentSchedule.</summary>
+    <Fact>
+    Public Sub EmploymentPageChangesItsContactsAndValidatesItsSchedules()
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim employment = AddEmploymentOrSchool("Employment", "CompanyName")
+        Dim page = "/CaseManagement/FamilyEmployment/Show/" & employment, contacts = "/CaseManagement/FamilyEmploymentContacts/"
+        Assert.Contains(contacts & "Add?parentId=" & employment, Site.GetPage(page))
+        Site.Post(contacts & "Create?parentId=" & employment, "FamilyEmploymentID", employment.ToString(), "ContactTypeID", "1", "ContactName", "Boss", "PhoneNumber", "5550001111")
+        Dim contactID = Regex.Match(Site.GetPage(page), "FamilyEmploymentContacts/Edit/(\d+)").Groups(1).Value
+        Site.Post(contacts & "Update/" & contactID & "?parentId=" & employment, "FamilyEmploymentID", employment.ToString(), "ContactTypeID", "1", "ContactName", "Boss changed", "PhoneNumber", "5550002222")
+        Assert.Contains("<td>Boss changed</td>", Site.GetPage(page))
+
+        Dim schedule = Site.Post("/CaseManagement/FamilyEmploymentSchedule/Create?Header=h&familyEmploymentID=" & employment, "EffectiveDate", "02/01/2026", "WeeklyHours", "0", "Memo", "no hours")
+        Assert.Contains("no hours", Site.GetPage(page))
+        Dim validated = Site.GetPage("/CaseManagement/FamilyEmploymentSchedule/ValidateEmploymentSchedule?" & Regex.Match(schedule, "FamilyEmploymentScheduleID=\d+").Value)
+        Assert.Contains("""FamilyEmploymentID"":" & employment, validated)
+        Assert.DoesNotContain("no hours", Site.GetPage(page))
+    End Sub
 End Class

@@ -2,6 +2,6 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Contacts</h3>
-    <p><a href="<%= Url.Action("Add", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
-    <% Html.RenderAction("ListContent", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID}) %>">Add</a></p>
+    <% Html.RenderAction("ListContent", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID}) %>
 </asp:Content>
