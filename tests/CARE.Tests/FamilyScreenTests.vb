@@ -678,7 +678,8 @@ Public Class FamilyScreenTests
     End Function
 
     ''' <summary>An employment's page lists its contacts and week schedules (under the employment's ID): a contact added
-    ''' from its link is changed; a schedule left with no weekly hours is removed by ValidateEmploymentSchedule.</summary>
+    ''' from its link is changed; a schedule left with no weekly hours is removed by ValidateEmploymentSchedule. The
+    ''' employer lookup gives an employer's name.</summary>
     <Fact>
     Public Sub EmploymentPageChangesItsContactsAndValidatesItsSchedules()
         Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
@@ -695,5 +696,8 @@ Public Class FamilyScreenTests
         Dim validated = Site.GetPage("/CaseManagement/FamilyEmploymentSchedule/ValidateEmploymentSchedule?" & Regex.Match(schedule, "FamilyEmploymentScheduleID=\d+").Value)
         Assert.Contains("""FamilyEmploymentID"":" & employment, validated)
         Assert.DoesNotContain("no hours", Site.GetPage(page))
+
+        Dim employer = Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('Lookup employer') RETURNING ""EmployerID""")
+        Assert.Contains("""name"":""Lookup employer""", Site.GetPage("/CaseManagement/FamilyEmployment/getEmployer?EmployerID=" & employer.ToString()))
     End Sub
 End Class
