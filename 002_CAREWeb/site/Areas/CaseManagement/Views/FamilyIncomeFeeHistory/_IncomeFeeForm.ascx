@@ -1,0 +1,30 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyIncomeFeeHistory)" %>
+<%-- An income/fee record's form (FamilyIncomeFeeHistoryController): Add posts to Create, Show to Update, with the fields
+     BindModel binds (the totals, rank and percentile as last calculated, ViewData FamilyFees and FoodProgramEligibility); InitialStateMedian as one value (BindModel reads it with CBool); FamilyFeeScheduleDate only for a
+     user who may see fee schedules (without it BindModel takes the date from the family's schedule). --%>
+<% Dim d = Function(v As Object) If(v Is Nothing OrElse CDate(v) = Date.MinValue, "", CDate(v).ToShortDateString())
+   Dim familyID = If(Model.FamilyID > 0, Model.FamilyID, ViewData("parentId"))
+   Dim assessments = CType(ViewContext.Controller, Object).ReturnIncomeAssessments()
+   Dim fees = ViewData("FamilyFees"), food = ViewData("FoodProgramEligibility") %>
+<% Html.RenderPartial("_ValidationErrors") %>
+<form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>">
+    <%= Html.Hidden("FamilyID", familyID) %>
+    <%= Html.Hidden("IncomeTotal", If(fees Is Nothing, If(Model.IncomeTotal, 0), fees.IncomeTotal)) %> <%= Html.Hidden("FoodProgramIncomeTotal", If(food Is Nothing, If(Model.FoodProgramIncomeTotal, 0), food.IncomeTotal)) %>
+    <%= Html.Hidden("Rank", If(fees Is Nothing, Model.Rank, fees.Rank)) %> <%= Html.Hidden("Percentile", If(fees Is Nothing, Model.Percentile, fees.Percentile)) %>
+    <p><label for="IncomeAssessment">Income assessment</label>
+       <select name="IncomeAssessment" id="IncomeAssessment"><% For Each a In assessments %><option value="<%= a.ID %>"<%= If(a.ID = CStr(Model.IncomeAssessment), " selected=""selected""", "") %>><%= Html.Encode(a.Text) %></option><% Next %></select></p>
+    <p><label for="EffectiveDate">Income effective date</label> <%= Html.TextBox("EffectiveDate", d(Model.EffectiveDate)) %>
+       <label for="FamilyFeeEffectiveDate">Fee effective date</label> <%= Html.TextBox("FamilyFeeEffectiveDate", d(Model.FamilyFeeEffectiveDate)) %>
+       <label for="FoodProgramCertDate">Food program cert date</label> <%= Html.TextBox("FoodProgramCertDate", d(Model.FoodProgramCertDate)) %></p>
+    <p><label for="Size">Family size</label> <%= Html.TextBox("Size", Model.Size) %>
+       <label for="FoodProgramSize">Food program size</label> <%= Html.TextBox("FoodProgramSize", Model.FoodProgramSize) %>
+       <label for="Report801Aand801BSize">801A/801B size</label> <%= Html.TextBox("Report801Aand801BSize", Model.Report801Aand801BSize) %></p>
+    <p><label for="FamilyFeeType">Fee type</label> <%= Html.TextBox("FamilyFeeType", Model.FamilyFeeType) %>
+       <label><%= Html.CheckBox("WaiveFee", CBool(Model.WaiveFee)) %> Waive fee</label>
+       <label><%= Html.CheckBox("WaiveFoodProgramEligibility", CBool(Model.WaiveFoodProgramEligibility)) %> Waive food program eligibility</label></p>
+    <p><label><%= Html.RadioButton("InitialStateMedian", "True", CBool(Model.InitialStateMedian)) %> Initial</label>
+       <label><%= Html.RadioButton("InitialStateMedian", "False", Not CBool(Model.InitialStateMedian)) %> Recertification</label>
+       <label><%= Html.CheckBox("NewFamilyFeeSchedule", Model.NewFamilyFeeSchedule.GetValueOrDefault()) %> New fee schedule</label>
+       <% If CBool(If(ViewData("AllowView_FFSched"), False)) Then %><label for="FamilyFeeScheduleDate">Fee schedule date</label> <%= Html.TextBox("FamilyFeeScheduleDate", d(Model.FamilyFeeScheduleDate)) %><% End If %></p>
+    <input type="submit" value="Save" />
+</form>
