@@ -1,7 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%-- A day/time line of an employment or school schedule's working copy (FamilyEmploymentScheduleDetailController,
      FamilySchoolScheduleDetailController): Add posts to Create, Show/Edit to Update (the bound Variable, StartTime,
-     StopTime, Hours, WeeklyHours); an employment line's days (Sun ... Sat) post to detailDays; ListContent lists the
+     StopTime, Hours, WeeklyHours; a school line's days as Sunday ... Saturday); an employment line's days (Sun ... Sat) post to detailDays; ListContent lists the
      lines with their delete buttons; WeekDaysPopup offers the days. --%>
 <% Dim ctl = CStr(ViewContext.RouteData.Values("controller"))
    Dim k = ctl.Replace("Family", "").Replace("ScheduleDetail", "")
@@ -33,6 +33,10 @@
     <p><label><%= Html.CheckBox("Variable", CBool(Model.Variable)) %> Variable</label></p>
     <p><label for="StartTime">Start</label> <%= Html.TextBox("StartTime", t(Model.StartTime)) %> <label for="StopTime">Stop</label> <%= Html.TextBox("StopTime", t(Model.StopTime)) %></p>
     <p><label for="Hours">Hours</label> <%= Html.TextBox("Hours", Model.Hours) %> <label for="WeeklyHours">Weekly hours</label> <%= Html.TextBox("WeeklyHours", Model.WeeklyHours) %></p>
+    <% If k = "School" Then
+           Dim schoolDays As IEnumerable(Of Object) = Model.FamilySchoolScheduleDetailDaysTemp %>
+    <p><% For i = 0 To 6 %><label><%= Html.CheckBox(Globalization.CultureInfo.InvariantCulture.DateTimeFormat.DayNames(i), schoolDays.Any(Function(x) CInt(x.DayID) = i + 1)) %> <%= days(i) %></label> <% Next %></p>
+    <% End If %>
     <input type="submit" value="Save" />
 </form>
 <% If Not adding AndAlso k = "Employment" Then
