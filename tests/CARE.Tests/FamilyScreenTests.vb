@@ -674,4 +674,82 @@ Public Class FamilyScreenTests
             Return reader.ReadToEnd()
         End Using
     End Function
+    ''' <summary>An income/fee record added from its form (InitialStateMedian posted as one value) shows its fee for the family's
+    ''' schedule and size once an income is added under it; changed to size 4 and recertification, it shows the size-4 fee.</summary>
+    <Fact>
+    Public Sub IncomeFeeRecordIsAddedAndChangedWithItsFee()
+        Dim id = AddFamily("Inc" & TestData.UniqueText())
+        AddFeeSchedule(id)
+        Sql("INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""Rank"", ""FamilyFeeDescriptionID"") SELECT '2020-01-01', 4, 2000, 7, 4, 30, 1, ""FamilyFeeSchedule"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & id)
+        Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/"
+        Assert.Contains("name=""InitialStateMedian"" type=""radio"" value=""False""", Site.GetPage(path & "Add?familyID=" & id))
+        Dim form = {"FamilyID", id.ToString(), "IncomeTotal", "0", "IncomeAssessment", "0", "EffectiveDate", "01/01/2026", "FamilyFeeEffectiveDate", "02/01/2026", "FoodProgramCertDate", "01/01/2026",
+                    "Size", "3", "FoodProgramSize", "3", "FamilyFeeType", "0", "WaiveFee", "false", "WaiveFoodProgramEligibility", "false", "InitialStateMedian", "True", "FamilyFeeScheduleDate", ""}
+        Site.Post(path & "Create", form)
+        Dim record = CInt(Sql("SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & id))
+        Dim source = Sql("INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID""").ToString()
+        Sql("INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") VALUES (" & record & ", " & source & ", 2500)")
+        Assert.Contains("full-time fee 5.0000, part-time fee 3.0000", Site.GetPage(path & "Show/" & record))
+
+        form(13) = "4" : form(23) = "False"
+        Assert.Contains("full-time fee 7.0000, part-time fee 4.0000", Site.Post(path & "Update/" & record, form))
+        Assert.Equal("4 False", Sql("SELECT ""Size"" || ' ' || initcap(""InitialStateMedian""::text) FROM ""tblFamilyIncomeFeeHistory"" WHERE ""IncomeFeeID"" = " & record))
+    End Sub
+
+    ''' <summary>An income under an income/fee record, added with two calculation lines: its member's name looked up, listed on the
+    ''' record's page, changed with its second line kept (posted under the line's own suffix from Edit), and deleted.</summary>
+    <Fact>
+    Public Sub IncomeIsAddedWithItsCalculationLinesChangedAndDeleted()
+        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING")
+        Dim lastName = "Inc" & TestData.UniqueText()
+        Dim id = AddFamily(lastName)
+        Dim record = AddIncomeRecord(id, "2026-01-01", 100)
+        Dim screen = "/CaseManagement/IncomeFee/" & record & "/Income/"
+        Assert.Equal("Ann " & lastName, Site.GetPage(screen & "ReturnFamilyMemberName?familyMemberID=1"))
+        Dim source = Sql("SELECT ""IncomeSourceID"" FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" = " & record).ToString()
+        Site.Post(screen & "Create", "FamilyIncomeFeeHistoryID", record.ToString(), "IncomeSourceID", source, "FamilyMemberID", "1", "FamilyMemberName", "Ann", "IncomeAmount", "2600",
+                  "IncomeCalculationMethod", "1", "IncomeDescription", "Wages", "CalcTotalAmount1", "2000", "CalcWeeklyHrs1", "40", "CalcTotalAmount2", "600", "IncomeDescription2", "Tips")
+        Assert.Contains("<td>2600.0000</td>", Site.GetPage("/CaseManagement/Family/" & id & "/IncomeFee/Show/" & record))
+        Dim income = Sql("SELECT ""FamilyIncomeID"" FROM ""tlnkFamilyIncome"" WHERE ""IncomeAmount"" = 2600 AND ""IncomeFeeID"" = " & record).ToString()
+        Dim line = Regex.Match(Site.GetPage(screen & "Edit/" & income), "name=""CalcTotalAmount(_\d+)"" type=""text"" value=""600.0000""").Groups(1).Value
+        Site.Post(screen & "Update/" & income, "FamilyIncomeFeeHistoryID", record.ToString(), "IncomeSourceID", source, "FamilyMemberID", "1", "FamilyMemberName", "Ann", "IncomeAmount", "2700",
+                  "IncomeCalculationMethod", "1", "IncomeDescription", "Wages", "CalcTotalAmount1", "2100", "CalcTotalAmount" & line, "600", "IncomeDescription" & line, "Tips")
+        Assert.Equal("2100.0000 Wages,600.0000 Tips", Sql("SELECT string_agg(d.""CalcTotalAmount"" || ' ' || d.""IncomeDescription"", ',' ORDER BY d.""CalcTotalAmount"" DESC) FROM ""tlnkFamilyIncomeCalculationDetail"" d JOIN ""tlnkFamilyIncomeCalculation"" c USING (""FamilyIncomeCalculationID"") WHERE c.""FamilyIncomeID"" = " & income))
+        Site.Post(screen & "Delete/" & income)
+        Assert.DoesNotContain("<td>2700.0000</td>", Site.GetPage(screen & "ListContent"))
+    End Sub
+
+    ''' <summary>A school's page lists its contacts (one changed from its link) and its schedules; a schedule line's days are kept
+    ''' as changed on its form and saved with the schedule, a line edit left unsaved is undone by RefreshTempSched, and a schedule
+    ''' with no weekly hours is removed by ValidateSchoolSchedule.</summary>
+    <Fact>
+    Public Sub SchoolPageChangesItsContactsAndScheduleLineDays()
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim school = AddEmploymentOrSchool("School", "Name"), page = "/CaseManagement/FamilySchool/Show/" & school, contacts = "/CaseManagement/FamilySchoolContact/"
+        Assert.Contains(contacts & "Add?parentId=" & school, Site.GetPage(page))
+        Site.Post(contacts & "Create?parentId=" & school, "FamilySchoolID", school.ToString(), "ContactTypeID", "1", "ContactName", "Dean", "PhoneNumber", "5550001111")
+        Dim contact = Regex.Match(Site.GetPage(page), "FamilySchoolContact/Edit/(\d+)").Groups(1).Value
+        Site.Post(contacts & "Update/" & contact & "?parentId=" & school, "FamilySchoolID", school.ToString(), "ContactTypeID", "1", "ContactName", "Dean changed", "PhoneNumber", "5550002222")
+        Assert.Contains("<td>Dean changed</td>", Site.GetPage(page))
+
+        Dim screen = "/CaseManagement/FamilySchoolSchedule/", lines = "/CaseManagement/FamilySchoolScheduleDetail/"
+        Dim schedule = Regex.Match(Site.Post(screen & "Create?Header=h&familySchoolID=" & school, "EffectiveDate", "02/01/2026", "WeeklyHours", "8", "Memo", "autumn"), "FamilySchoolScheduleID=\d+").Value
+        Assert.Contains("<td>autumn</td>", Site.GetPage(page))
+        Dim line = Regex.Match(Site.Post(lines & "Create?" & schedule, "StartTime", "08:00", "StopTime", "12:00", "Hours", "4", "Monday", "true", "Wednesday", "true"), "FamilySchoolScheduleDetailID=\d+").Value
+        Assert.Contains("<input checked=""checked"" id=""Wednesday""", Site.GetPage(lines & "Edit?" & schedule & "&" & line))
+        Site.Post(lines & "Update?" & schedule & "&" & line, "StartTime", "08:00", "StopTime", "12:00", "Hours", "4", "Monday", "false", "Wednesday", "false", "Friday", "true")
+        Site.Post(screen & "Update?Header=h&familySchoolID=" & school & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "4", "Memo", "autumn")
+        Dim saved = "FROM ""tblFamilySchoolScheduleDetail"" JOIN ""tblFamilySchoolScheduleDetailDay"" USING (""FamilySchoolScheduleDetailID"") WHERE ""FamilySchoolScheduleID"" = " & schedule.Split("="c)(1)
+        Assert.Equal("4.0000 6", Sql("SELECT ""Hours"" || ' ' || string_agg(""DayID""::text, ',') " & saved & " GROUP BY ""Hours"""))
+        Assert.Contains("name=""Sat""", Site.GetPage(lines & "WeekDaysPopup?WeeklySchedule=4"))
+
+        Dim tempLine = Regex.Match(Site.GetPage(screen & "Show?Header=h&familySchoolID=" & school & "&" & schedule), "FamilySchoolScheduleDetailID=\d+").Value
+        Site.Post(lines & "Update?" & schedule & "&" & tempLine, "StartTime", "09:00", "StopTime", "11:00", "Hours", "2", "Friday", "true")
+        Site.GetPage(lines & "RefreshTempSched/" & schedule.Split("="c)(1))
+        Assert.Contains("<td>08:00</td><td>12:00</td>", Site.GetPage(lines & "ListContent?familySchoolID=" & school & "&" & schedule))
+
+        Site.Post(screen & "Update?Header=h&familySchoolID=" & school & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "0", "Memo", "autumn")
+        Assert.Contains("""FamilyschoolID"":" & school, Site.GetPage(screen & "ValidateSchoolSchedule?" & schedule))
+        Assert.DoesNotContain("<td>autumn</td>", Site.GetPage(page))
+    End Sub
 End Class
