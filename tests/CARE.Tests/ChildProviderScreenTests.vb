@@ -82,9 +82,20 @@ Public Class ChildProviderScreenTests
         Dim programID = ChildProviderData.NewProgram()
         Site.Post("/CaseManagement/Provider/UpdatePrograms/" & providerID, "assigned_programs", programID.ToString())
         Assert.Contains("value=""" & programID & """ checked=""checked""", Site.GetPage("/CaseManagement/Provider/Programs/" & providerID))
+        Dim typeID As Integer
         Using db As New CAREEntities
-            Assert.Equal(12, db.Providers.Single(Function(p) p.ID = providerID).MaximumEnrollment.Value)
+            Dim provider = db.Providers.Single(Function(p) p.ID = providerID)
+            Assert.Equal(12, provider.MaximumEnrollment.Value)
+            typeID = provider.ProviderTypeID.Value
         End Using
+        ' Found by the search, renamed on its screen, and each of its tabs opens on it.
+        Assert.Contains("/CaseManagement/Provider/Show/" & providerID & """", Site.GetPage("/CaseManagement/Provider/Search?denied=0&providerName=" & Uri.EscapeDataString(name)))
+        Dim updated = Site.Post("/CaseManagement/Provider/Update/" & providerID, "Name", name & "x", "ProviderTypeID", typeID.ToString(), "Category", "1", "ZipCode", "95000", "MailZipCode", "")
+        Assert.Contains("<h2>Provider " & providerID & ": " & name & "x", updated)
+        For Each tabName In {"Classroom", "Characteristics", "Contact", "Reminder", "Documents", "GAIN", "Garnishments", "LaserficheDocuments", "LogNotes", "NonOperationalDays",
+                         "PaymentAlert", "DirectDeposit", "RateBook", "RequestForDocumentation", "Status", "Trustline", "ATSLogins", "Children"}
+            Assert.Contains("<h2>Provider " & providerID & ":", Site.GetPage("/CaseManagement/Provider/" & tabName & "/" & providerID))
+        Next
     End Sub
 
     ''' <summary>J053, J054: a teacher is added to the provider's classroom, and its Monday copied to the week's other weekdays.</summary>
@@ -103,11 +114,18 @@ Public Class ChildProviderScreenTests
         Using db As New CAREEntities
             teacherID = db.ClassroomTeachers.Single(Function(t) t.ClassroomID = classroomID).ID
         End Using
+        Dim teachers = "/CaseManagement/Classroom/" & classroomID & "/Teachers/"
+        Dim edit = Function(stopDate As String) Site.Post(teachers & "Update/" & teacherID, "ClassroomID", classroomID.ToString(), "LastName", teacher,
+                                                         "FirstName", "Tina", "StartDate", "01/01/2027", "StopDate", stopDate, "PrimaryTeacher", "true")
+        Assert.Contains("Stop date must be on or after start date.", edit("12/31/2026"))
+        Assert.Contains("6/30/2027", edit("06/30/2027"))
         Dim schedule = "/CaseManagement/ProviderClassroomTeacherSchedule/"
         Site.Post(schedule & "Create?parentId=" & teacherID, "TeacherID", teacherID.ToString(), "Day", "2", "StartTime", "01/01/1900 08:00",
                   "StopTime", "01/01/1900 14:00", "Hours", "6")
         Site.GetPage(schedule & "CopyDay?TeacherID=" & teacherID & "&StartTime=01/01/1900%2008:00&StopTime=01/01/1900%2014:00&Day=2&Hours=6")
         Assert.Contains("""weeklyHours"":30", Site.GetPage(schedule & "updateHours?parentId=" & teacherID))
+        Assert.Contains("The teacher record was successfully deleted.", Site.Post(teachers & "Delete/" & teacherID))
+        Assert.DoesNotContain(teacher, Site.GetPage(teachers & "List"))
     End Sub
 
     ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
@@ -207,7 +225,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J051, J056, J058, J059, J062, J064, J068) and the
+    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J050, J051, J056, J058, J059, J062, J064, J068) and the
     ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
     ''' </summary>
     <Theory>
@@ -216,6 +234,7 @@ Public Class ChildProviderScreenTests
     <InlineData("/CaseManagement/Child/{c}/Status/Add", "Child/Status/{c}", "ChildID={c}|StatusStartDate=01/01/2027|StatusMemo={u}")>
     <InlineData("/CaseManagement/ChildEmergencyContact/Add?parentId={c}", "Child/EmergencyContactInfo/{c}", "ChildID={c}|Name={u}|PhoneNumber=5551112222")>
     <InlineData("/CaseManagement/Provider/{p}/Classroom/Add", "Provider/Classroom/{p}", "ProviderID={p}|Name={u}|MaximumEnrollment=10")>
+    <InlineData("/CaseManagement/Provider/{p}/ATSLogin/Add", "Provider/ATSLogins/{p}", "ProviderID={p}|Login={u}|Password=pw|FirstName=Pat|LastName=Login")>
     <InlineData("/CaseManagement/Provider/{p}/GAIN/Add", "Provider/GAIN/{p}", "ProviderID={p}|GAINNumber={u}")>
     <InlineData("/CaseManagement/Provider/{p}/Status/Add", "Provider/Status/{p}", "ProviderID={p}|StatusStartDate=01/01/2027|StatusMemo={u}")>
     <InlineData("/CaseManagement/Provider/{p}/LogNotes/Add", "Provider/LogNotes/{p}", "ProviderID={p}|LogDate=01/01/2027|LogNotes={u}")>
@@ -294,6 +313,65 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""MaxProvider"":1", Site.GetPage(String.Format(check, second)))
         ' The child already there does not count against itself.
         Assert.Contains("""MaxProvider"":0", Site.GetPage(String.Format(check, first)))
+    End Sub
+
+    ''' <summary>J009: the program of the schedule's regular rows is changed on the child's program tab (none refused), and made the child's default.</summary>
+    <Fact>
+    Public Sub ScheduleRowsProgramIsChangedAndMadeTheChildsDefault()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
+        Dim programID = ChildProviderData.NewProgram()
+        Using db As New CAREEntities
+            db.ScheduleDetails.AddObject(New ScheduleDetail With {.Schedule = db.Schedules.Single(Function(s) s.ID = scheduleID),
+                                         .PaymentType = db.PaymentTypes.First(Function(t) t.Code = "01"), .WeeklyHours = 20})
+            db.SaveChanges()
+        End Using
+        Dim route = "/CaseManagement/Child/" & childID & "/ProgramSchedule/"
+        Assert.Contains("name=""ProgramIDCurrent""", Site.GetPage(route & "EditProgram/" & scheduleID & "?ScheduleId=" & scheduleID & "&PaymentType=R"))
+        Dim fields = {"ScheduleID", scheduleID.ToString(), "PaymentType", "R", "StartDate", "01/01/2027", "StopDate", "06/30/2027", "ProgramIDCurrent", ""}
+        Assert.Contains("An program name is required.", Site.Post(route & "Update/" & scheduleID, fields.Concat({"ProgramID", ""}).ToArray()))
+        Site.Post(route & "Update/" & scheduleID, fields.Concat({"ProgramID", programID.ToString()}).ToArray())
+        Assert.Contains("<td>R</td><td>" & programID & "</td>", Site.GetPage(route & "List"))
+        Assert.Contains("""success"":1", Site.GetPage(route & "UpdateDefaultProgram?ChildID=" & childID & "&ProgramID=" & programID))
+        Using db As New CAREEntities
+            Assert.Equal(programID, db.Children.Single(Function(c) c.ID = childID).DefaultProgramID.Value)
+        End Using
+    End Sub
+
+    ''' <summary>J015: the child is transferred to another family; its transfer tab lists the move.</summary>
+    <Fact>
+    Public Sub ChildIsTransferredToAnotherFamily()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
+        Dim toFamilyID = ChildProviderData.NewFamily()
+        Assert.Contains("name=""FamilyIDFrom"" type=""text"" value=""" & familyID & """", Site.GetPage("/CaseManagement/ChildTransfer/Add?parentId=" & childID))
+        Site.Post("/CaseManagement/ChildTransfer/Create?parentId=" & childID, "ChildID", childID.ToString(), "FamilyIDFrom", familyID.ToString(), "FamilyIDTo", toFamilyID.ToString())
+        Assert.Contains("<td>" & familyID & "</td><td>" & toFamilyID & "</td>", Site.GetPage("/CaseManagement/Child/Transfer/" & childID))
+        Using db As New CAREEntities
+            Assert.Equal(toFamilyID, db.Children.Single(Function(c) c.ID = childID).FamilyID)
+        End Using
+    End Sub
+
+    ''' <summary>J052: a classroom's log note is added (a missing date refused), listed, edited and deleted.</summary>
+    <Fact>
+    Public Sub ClassroomLogNoteIsAddedEditedAndDeleted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Classroom/Create", "ProviderID", providerID.ToString(), "Name", "Room", "MaximumEnrollment", "10")
+        Dim classroomID, noteID As Integer
+        Using db As New CAREEntities
+            classroomID = db.Classrooms.Single(Function(c) c.ProviderID = providerID).ID
+        End Using
+        Dim notes = "/CaseManagement/Classroom/" & classroomID & "/LogNotes/"
+        Dim note = "Note " & TestData.UniqueText()
+        Assert.Contains("You must enter a log date.", Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", ""))
+        Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", "01/03/2027")
+        Assert.Contains(note, Site.GetPage(notes & "List"))
+        Using db As New CAREEntities
+            noteID = db.ClassroomLogNotes.Single(Function(n) n.ClassroomID = classroomID).ID
+        End Using
+        Assert.Contains(note & " edited", Site.Post(notes & "Update/" & noteID, "ClassroomID", classroomID.ToString(), "LogEntry", note & " edited", "LogDate", "01/04/2027"))
+        Assert.Contains("The log note record was successfully deleted.", Site.Post(notes & "Delete/" & noteID))
+        Assert.DoesNotContain(note, Site.GetPage(notes & "List"))
     End Sub
 End Class
 

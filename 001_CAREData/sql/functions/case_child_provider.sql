@@ -546,24 +546,40 @@ LANGUAGE sql STABLE AS $$
     WHERE c."ChildID" = "criChildID" AND coalesce(f."SecondaryFirstName", f."SecondaryLastName") IS NOT NULL
 $$;
 
--- ChildProgramScheduleRepository.List / Find (listed for utilities; the child's program tab needs them): the
--- child's schedules with their program (criChildID is the child for List and the schedule for Find; on
--- criEffectiveDate only the schedules in effect then), newest first.
+-- ChildProgramScheduleRepository.List / Find (the child's program tab): the child's schedules, one row a payment
+-- type (R regular, V vacation) and program of their weekly rows (a schedule without rows once), with those rows'
+-- weekly hours (criChildID is the child for List and the schedule for Find; on criEffectiveDate only the
+-- schedules in effect then), newest first.
 CREATE OR REPLACE FUNCTION "ChildProgramSchedules"("criChildID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("ScheduleID" integer, "DisplayID" integer, "ProviderName" text, "ProviderNameDisplay" text, "StartDate" timestamp,
     "StopDate" timestamp, "StartDateFormatted" text, "StopDateFormatted" text, "WeeklyHours" text, "PaymentType" text,
     "ProgramID" integer, "ProgramName" text)
 LANGUAGE sql STABLE AS $$
     SELECT s."ScheduleID", s."ScheduleID", p."ProviderName", p."ProviderID" || ' ' || coalesce(p."ProviderName", ''), s."StartDate", s."StopDate",
-           to_char(s."StartDate", 'MM/DD/YYYY'), to_char(s."StopDate", 'MM/DD/YYYY'), coalesce(s."WeeklyHoursRegular", 0)::text, pt."PaymentType",
-           d."ProgramID", pr."ProgramName"
+           to_char(s."StartDate", 'MM/DD/YYYY'), to_char(s."StopDate", 'MM/DD/YYYY'), coalesce(sum(d."WeeklyHours"), 0)::text,
+           CASE WHEN pt."PaymentTypeCode" = '01' THEN 'R' WHEN pt."PaymentTypeCode" IS NOT NULL THEN 'V' END, d."ProgramID", pr."ProgramName"
     FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
-    LEFT JOIN LATERAL (SELECT x."ProgramID", x."PaymentTypeID" FROM "tblScheduleDetail" x WHERE x."ScheduleID" = s."ScheduleID"
-                       ORDER BY x."ScheduleDetailID" LIMIT 1) d ON true
+    LEFT JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     LEFT JOIN "tblProgram" pr ON pr."ProgramID" = d."ProgramID" LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
     WHERE (s."ChildID" = "criChildID" OR s."ScheduleID" = "criChildID")
       AND ("criEffectiveDate" IS NULL OR (coalesce(s."StartDate", '-infinity') <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate"))
-    ORDER BY s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC
+    GROUP BY s."ScheduleID", p."ProviderID", pt."PaymentTypeCode", d."ProgramID", pr."ProgramName"
+    ORDER BY s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC, pt."PaymentTypeCode", pr."ProgramName"
+$$;
+
+-- ChildProgramScheduleRepository.Update (the child's program tab, edit program): the child's schedule's weekly
+-- rows of the payment type (01 regular, 02 vacation) that were under program criProgramIDCurrent (0: none) are
+-- put under criProgramIDNew.
+CREATE OR REPLACE FUNCTION "UpdateChildProgramSchedule"("criScheduleID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL,
+    "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaymentTypeCode" text DEFAULT NULL,
+    "criProgramIDCurrent" integer DEFAULT NULL, "criProgramIDNew" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
+RETURNS void
+LANGUAGE sql AS $$
+    UPDATE "tblScheduleDetail" d SET "ProgramID" = "criProgramIDNew"
+    FROM "tblSchedule" s, "tlkpPaymentType" pt
+    WHERE s."ScheduleID" = d."ScheduleID" AND pt."PaymentTypeID" = d."PaymentTypeID" AND d."ScheduleID" = "criScheduleID"
+      AND s."ChildID" = "criChildID" AND pt."PaymentTypeCode" = "criPaymentTypeCode" AND coalesce(d."ProgramID", 0) = coalesce("criProgramIDCurrent", 0);
+    UPDATE "tblSchedule" s SET "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp WHERE s."ScheduleID" = "criScheduleID"
 $$;
 
 -- ChildController.Payments: the child's payments (tblProviderPaymentQueue) by program, provider, voucher month
@@ -674,12 +690,14 @@ LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM days, fy WHERE days.d >= fy.first AND days.d < fy.first + interval '1 year'
 $$;
 
--- ChildProgramScheduleRepository.UpdateDefaultProgram: the child's default program.
+-- ChildProgramScheduleRepository.UpdateDefaultProgram: the child's default program; the rows updated (1).
+DROP FUNCTION IF EXISTS "Child_DefaultProgram"(integer, integer, integer);
 CREATE OR REPLACE FUNCTION "Child_DefaultProgram"("criChildID" integer DEFAULT NULL, "criDefaultProgramID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
-RETURNS void
+RETURNS integer
 LANGUAGE sql AS $$
-    UPDATE "tblChild" c SET "DefaultProgramID" = nullif("criDefaultProgramID", 0), "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
-    WHERE c."ChildID" = "criChildID"
+    WITH u AS (UPDATE "tblChild" c SET "DefaultProgramID" = nullif("criDefaultProgramID", 0), "UpdateUserID" = "criUserID", "UpdateDate" = localtimestamp
+               WHERE c."ChildID" = "criChildID" RETURNING 1)
+    SELECT count(*)::int FROM u
 $$;
 
 -- ChildEmergencyContactRepository.CopyToAllChildren: the child's emergency contacts copied to each child of the
