@@ -331,7 +331,7 @@ Public Class ChildProviderScreenTests
         Dim fields = {"ScheduleID", scheduleID.ToString(), "PaymentType", "R", "StartDate", "01/01/2027", "StopDate", "06/30/2027", "ProgramIDCurrent", ""}
         Assert.Contains("An program name is required.", Site.Post(route & "Update/" & scheduleID, fields.Concat({"ProgramID", ""}).ToArray()))
         Site.Post(route & "Update/" & scheduleID, fields.Concat({"ProgramID", programID.ToString()}).ToArray())
-        Assert.Contains("<td>R</td><td>" & programID & "</td>", Site.GetPage(route & "List"))
+        Assert.Contains("EditProgram/" & scheduleID & "?ScheduleId=" & scheduleID & "&ProgramID=" & programID & "&", Site.GetPage(route & "List"))
         Assert.Contains("""success"":1", Site.GetPage(route & "UpdateDefaultProgram?ChildID=" & childID & "&ProgramID=" & programID))
         Using db As New CAREEntities
             Assert.Equal(programID, db.Children.Single(Function(c) c.ID = childID).DefaultProgramID.Value)

@@ -3,5 +3,5 @@
 <% Html.RenderPartial("_Child", Model) %>
 <p>Program source: <%= ViewData("ProgramLevel") %></p>
 <p><a href="<%= Url.Action("Add", "ChildProgram", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildProgram", New With {.parentId = Model.ID}) %>
-<p><a href="<%= Url.Action("Add", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>
+<h3>Schedules by program</h3><% Html.RenderAction("ListContent", "ChildProgramSchedule", New With {.parentId = Model.ID}) %>
 </asp:Content>
