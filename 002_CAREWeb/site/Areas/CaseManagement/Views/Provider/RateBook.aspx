@@ -5,6 +5,6 @@
     <label for="RateBookID">RateBookID</label> <%= Html.TextBox("RateBookID", Model.RateBookID) %>
     <input type="submit" value="Show" />
 </form>
-<p>Descriptions: <% If ViewData("Description") IsNot Nothing Then %><% For Each d In ViewData("Description") %><%= Html.Encode(d.ToString()) %>; <% Next %><% End If %></p>
+<p>Descriptions: <% If ViewData("Description") IsNot Nothing Then %><% For Each d As CAREData.RateBookDetail In ViewData("Description") %><%= Html.Encode(If(d.RateBookDetailDescription Is Nothing, "", d.RateBookDetailDescription.Name)) %>; <% Next %><% End If %></p>
 <p>Effective dates: <% If ViewData("EffectiveDate") IsNot Nothing Then %><% For Each d In ViewData("EffectiveDate") %><%= Html.Encode(If(TypeOf d Is SelectListItem, d.Text, d.ToString())) %>; <% Next %><% End If %></p>
 </asp:Content>
