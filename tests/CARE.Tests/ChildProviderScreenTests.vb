@@ -295,6 +295,129 @@ Public Class ChildProviderScreenTests
         ' The child already there does not count against itself.
         Assert.Contains("""MaxProvider"":0", Site.GetPage(String.Format(check, first)))
     End Sub
+
+    ''' <summary>J059: a GAIN number added on the provider's GAIN screen is changed and deleted there.</summary>
+    <Fact>
+    Public Sub GAINNumberIsChangedAndDeleted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/Provider/" & providerID & "/GAIN/", tab = "/CaseManagement/Provider/GAIN/" & providerID, number = "G" & TestData.UniqueText()
+        Site.Post(path & "Create", "ProviderID", providerID.ToString(), "GAINNumber", number)
+        Dim id = Regex.Match(Site.GetPage(tab), "GAIN/Edit/(\d+)").Groups(1).Value
+        Site.Post(path & "Update/" & id, "ProviderID", providerID.ToString(), "GAINNumber", number & "x")
+        Assert.Contains("<td>" & number & "x</td>", Site.GetPage(tab))
+        Assert.Contains("successfully deleted", Site.Post(path & "Delete/" & id))
+        Assert.DoesNotContain(number, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J060: a garnishment is added (shown as a percentage), changed to an amount, and its list counts what its
+    ''' ledger lines have paid the payee.</summary>
+    <Fact>
+    Public Sub GarnishmentIsAddedChangedAndCountsWhatItDeducted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/Provider/" & providerID & "/Garnishments/"
+        Dim fields = {"ProviderID", providerID.ToString(), "GarnishmentType", "1", "GarnishmentRate", "10", "GarnishmentTotal", "500",
+                      "StartDate", "01/01/2027", "StopDate", "12/31/2027", "PayTo", providerID.ToString()}
+        Dim shown = Site.Post(path & "Create", fields)
+        Assert.Contains("10.00%", shown)
+        Dim id = CInt(Regex.Match(shown, "Garnishments/Edit/(\d+)").Groups(1).Value)
+        fields(3) = "2" : fields(5) = "40"
+        Assert.Contains("$40.00", Site.Post(path & "Update/" & id, fields))
+        AttendanceFeeData.Execute("INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"",
+            ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"",
+            ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"") VALUES ('1990-01-01', 0, 0, 0, @p0, @p1, '1990-01-01', '1990-01-01', 0, 0, 0, 25, 1, 25, false, 1, false, false, false, 0,
+            false, false, false, false)", providerID, id)
+        Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
+    End Sub
+
+    ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
+    ''' kept), found by the search and deleted.</summary>
+    <Fact>
+    Public Sub ProviderDocumentIsUploadedServedFoundAndDeleted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim category As New DocumentCategory With {.Name = "Licenses", .Code = "LI"}
+        Using db As New CAREEntities
+            db.DocumentCategories.AddObject(category)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/ProviderLaserficheDocument/", parent = "?parentId=" & providerID, text = "scan " & TestData.UniqueText()
+        Assert.Contains("name=""Filepath""", Site.GetPage(path & "Add" & parent))
+        Dim files As New FamilyScreenTests(Site)
+        Dim fields = {"ProviderID", providerID.ToString(), "Date", "03/01/2026", "Description", "March license", "DocumentCategoryID", category.ID.ToString()}
+        Dim id = Regex.Match(files.PostFile(path & "Create" & parent, "Filepath", text, fields), "providerDocumentID=(\d+)").Groups(1).Value
+        Assert.Equal(text, Site.GetPage(path & "ShowDocument?providerDocumentID=" & id))
+        fields(5) = "April license"
+        files.PostFile(path & "Update/" & id & parent, "Filepath", Nothing, fields)
+        Assert.Equal(text, Site.GetPage(path & "ShowDocument?providerDocumentID=" & id))
+        Assert.Contains("<td>April license</td>", Site.GetPage(path & "ListBySearchQuery" & parent & "&query=,licenses,april"))
+        Site.Post(path & "Delete/" & id & parent)
+        Assert.DoesNotContain("April license", Site.GetPage("/CaseManagement/Provider/Documents/" & providerID))
+    End Sub
+
+    ''' <summary>J065: an RMR payment alert added for a child at the provider lists for them, and by the dates it spans.</summary>
+    <Fact>
+    Public Sub RMRPaymentAlertIsAddedAndListedByItsDates()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/ProviderPaymentRMRAlert/", who = "childID=" & childID & "&providerID=" & providerID, text = "Above RMR " & TestData.UniqueText()
+        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", Site.GetPage(path & "AddAlert?" & who))
+        Site.Post(path & "Create", "ProviderID", providerID.ToString(), "ChildID", childID.ToString(), "StartDate", "01/01/2027", "StopDate", "01/31/2027", "Description", text)
+        Assert.Contains(text, Site.GetPage(path & "ListAlert?" & who))
+        Assert.Contains(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=01/15/2027&stopDate=02/28/2027"))
+        Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))
+    End Sub
+
+    ''' <summary>J066: a provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
+    ''' it answers the reminder's completion date.</summary>
+    <Fact>
+    Public Sub ProviderReminderIsAddedChangedAndGivenATask()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim specialist As New Specialist With {.FirstName = "Sam", .Active = True}
+        Dim task As New ComplianceTask With {.Name = "Inspection " & TestData.UniqueText(), .Provider = True}
+        Using db As New CAREEntities
+            db.Specialists.AddObject(specialist)
+            db.ComplianceTasks.AddObject(task)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/ProviderReminder/", parent = "?parentId=" & providerID, text = "Reminder " & TestData.UniqueText()
+        Assert.Contains("name=""SubmitFromAdd"" type=""hidden"" value=""True""", Site.GetPage(path & "Add" & parent))
+        Dim fields = {"ProviderID", providerID.ToString(), "SpecialistID", "", "DueDate", "05/01/2027", "CompletionDate", "", "Description", text,
+                      "ComplianceEntry", "false", "SubmitFromAdd", "True", "SelectTasks", ""}
+        Assert.Contains("You must select a specialist.", Site.Post(path & "Create" & parent, fields))
+        fields(3) = specialist.ID.ToString()
+        Dim id = CInt(Regex.Match(Site.Post(path & "Create" & parent, fields), "ProviderReminder/Update/(\d+)").Groups(1).Value)
+        fields(7) = "06/01/2027" : fields(13) = "False"
+        Assert.Contains("successfully updated", Site.Post(path & "Update/" & id & parent, fields))
+        Assert.Contains("<td>6/1/2027</td><td>" & text & "</td>", Site.GetPage("/CaseManagement/Provider/Reminder/" & providerID))
+        Assert.Contains("value=""" & task.ID & """", Site.GetPage(path & "TaskSelector?providerID=" & providerID & "&ProviderComplianceID=" & id))
+        Site.Post(path & "UpdateTasks?providerID=" & providerID & "&ProviderComplianceID=" & id, "assigned_tasks", task.ID.ToString())
+        Using db As New CAREEntities
+            Dim given = db.ProviderComplianceTasks.Single(Function(t) t.ProviderComplianceID = id)
+            Assert.Equal(task.ID, given.ComplianceTaskID)
+            Assert.Contains("""completionDate"":""6/1/2027""", Site.GetPage(path & "RequeryCompletionDate?providerComplianceTaskID=" & given.ID))
+        End Using
+    End Sub
+
+    ''' <summary>J067: opening Add makes the provider's request for documentation; its template and notes are saved, a required
+    ''' document assigned, and FindTemplate tells its template a letter.</summary>
+    <Fact>
+    Public Sub RequestForDocumentationIsMadeWithItsTemplateAndDocument()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim template As New ProviderNOATemplate With {.TemplateType = "Letter", .NOAText = "Dear provider", .Letter = True}
+        Dim document As New ProviderRequiredDocument With {.Name = "License " & TestData.UniqueText()}
+        Using db As New CAREEntities
+            db.ProviderNOATemplates.AddObject(template)
+            db.ProviderRequiredDocuments.AddObject(document)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/Provider/" & providerID & "/RequestForDocumentation/", notes = "Send " & TestData.UniqueText()
+        Dim id = Regex.Match(Site.GetPage(path & "Add"), "RequestForDocumentation/Edit/(\d+)").Groups(1).Value
+        Site.Post(path & "Update/" & id, "CreationDate", "01/02/2027", "EffectiveDate", "01/02/2027", "Notes", notes, "PrintAddress", "2", "Spanish", "false",
+                  "TemplateTypeID", "2", "TemplateID", template.ID.ToString())
+        Assert.Contains("<td>" & notes & "</td><td>2</td><td></td><td></td><td>" & template.ID & "</td>", Site.GetPage("/CaseManagement/Provider/RequestForDocumentation/" & providerID))
+        Assert.Contains("""letter"":1", Site.GetPage(path & "FindTemplate?TemplateID=" & template.ID))
+        Site.Post(path & "UpdateDocuments/" & id, "assigned_documents", document.ID.ToString())
+        Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", Site.GetPage(path & "RequiredDocuments/" & id))
+    End Sub
 End Class
 
 ''' <summary>Rows the child and provider screen tests make for themselves.</summary>

@@ -657,7 +657,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>POSTs fields and a text file (none when content is Nothing) as multipart in the administrator's session.</summary>
-    Private Function PostFile(path As String, fileField As String, content As String, ParamArray fields As String()) As String
+    Friend Function PostFile(path As String, fileField As String, content As String, ParamArray fields As String()) As String
         Dim boundary = "care" & TestData.UniqueText(), body As New Text.StringBuilder
         For i = 0 To fields.Length - 2 Step 2
             body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fields(i) & """" & vbCrLf & vbCrLf & fields(i + 1) & vbCrLf)

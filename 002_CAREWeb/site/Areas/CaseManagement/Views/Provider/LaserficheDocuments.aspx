@@ -1,5 +1,5 @@
 <%@ Page Title="Provider LaserficheDocuments" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.Provider)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
-<p><a href="<%= Url.Action("Add", "ProviderLaserficheDocument", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderLaserficheDocument", New With {.parentId = Model.ID}) %>
+<p><a href="<%= Url.Action("Add", "ProviderLaserficheDocument", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContentBySearchQuery", "ProviderLaserficheDocument", New With {.parentId = Model.ID, .query = String.Join(",", DirectCast(ViewData("query"), String()))}) %>
 </asp:Content>
