@@ -379,7 +379,9 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
         End Using
         Dim path = "/CaseManagement/ProviderReminder/", parent = "?parentId=" & providerID, text = "Reminder " & TestData.UniqueText()
-        Assert.Contains("name=""SubmitFromAdd"" type=""hidden"" value=""True""", Site.GetPage(path & "Add" & parent))
+        Dim add = Site.GetPage(path & "Add" & parent)
+        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", add)
+        Assert.Contains("name=""SubmitFromAdd"" type=""hidden"" value=""True""", add)
         Dim fields = {"ProviderID", providerID.ToString(), "SpecialistID", "", "DueDate", "05/01/2027", "CompletionDate", "", "Description", text,
                       "ComplianceEntry", "false", "SubmitFromAdd", "True", "SelectTasks", ""}
         Assert.Contains("You must select a specialist.", Site.Post(path & "Create" & parent, fields))
