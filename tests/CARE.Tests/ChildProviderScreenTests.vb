@@ -295,6 +295,83 @@ Public Class ChildProviderScreenTests
         ' The child already there does not count against itself.
         Assert.Contains("""MaxProvider"":0", Site.GetPage(String.Format(check, first)))
     End Sub
+
+    ''' <summary>A new schedule of a new child with a new provider; its ID.</summary>
+    Private Function NewScheduleOfANewChild() As Integer
+        Return ChildProviderData.NewSchedule(Site, ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()),
+                                             ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
+    End Function
+
+    ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task
+    ''' selector, changed (a record with a task), its task marked complete, and deleted.</summary>
+    <Fact>
+    Public Sub ScheduleComplianceIsAddedGivenATaskCompletedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), screen = "/CaseManagement/ScheduleCompliance/"
+        Dim specialist = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""Active"") VALUES ('Sam', true) RETURNING ""SpecialistID""").ToString()
+        Dim taskName = "Task " & TestData.UniqueText()
+        Dim task = AttendanceFeeData.Scalar("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES (@p0, false, false, true) RETURNING ""ComplianceTaskID""", taskName).ToString()
+        Dim fields = {"ScheduleID", scheduleID.ToString(), "DueDate", "05/01/2027", "SubmitFromAdd", "True", "SpecialistID", ""}
+        Assert.Contains("You must select a specialist.", Site.Post(screen & "Create?parentId=" & scheduleID, fields))
+        fields(7) = specialist
+        Dim id = Regex.Match(Site.Post(screen & "Create?parentId=" & scheduleID, fields), "ScheduleCompliance/Update/(\d+)").Groups(1).Value
+        Dim selector = screen & "TaskSelector?ScheduleID=" & scheduleID & "&ScheduleComplianceID=" & id
+        Assert.Contains(taskName, Site.GetPage(selector))
+        Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
+        Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")
+        Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")
+                                              WHERE c.""ScheduleComplianceID"" = @p0 AND c.""DueDate"" = '2027-05-15'", CInt(id)).ToString()
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", Site.Post("/CaseManagement/ScheduleComplianceTask/MarkComplete?scheduleComplianceTaskID=" & taskID))
+        Assert.Contains("""completionDate"":""""", Site.GetPage(screen & "RequeryCompletionDate?scheduleComplianceTaskID=" & taskID))
+        Dim tab = "/CaseManagement/Schedule/Compliance/" & scheduleID
+        Assert.Contains(screen & "Edit/" & id & "?", Site.GetPage(tab))
+        Assert.Equal("The Schedule compliance was successfully deleted.", Site.Post(screen & "Delete/" & id & "?parentId=" & scheduleID))
+        Assert.DoesNotContain(screen & "Edit/" & id & "?", Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J073: a schedule's fixed fee is refused without a description, added, listed, changed and deleted.</summary>
+    <Fact>
+    Public Sub ScheduleFixedFeeIsAddedChangedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), name = "Fee " & TestData.UniqueText()
+        Dim screen = "/CaseManagement/Schedule/" & scheduleID & "/FixedFees/", tab = "/CaseManagement/Schedule/FixedFees/" & scheduleID
+        Dim fields = {"ScheduleID", scheduleID.ToString(), "FeeDate", "02/01/2027", "Description", "", "Amount", "25", "AppliesTo", "1", "Recurrence", "0", "PaidByParent", "false"}
+        Assert.Contains("You must enter a description.", Site.Post(screen & "Create", fields))
+        fields(5) = name
+        Site.Post(screen & "Create", fields)
+        Dim id = Regex.Match(Site.GetPage(tab), "FixedFees/Edit/(\d+)").Groups(1).Value
+        fields(7) = "30"
+        Site.Post(screen & "Update/" & id, fields)
+        Assert.Equal(30D, CDec(AttendanceFeeData.Scalar("SELECT ""FeeAmount"" FROM ""tblScheduleFee"" WHERE ""ScheduleFeeID"" = @p0 AND ""FeeDescription"" = @p1", CInt(id), name)))
+        Assert.Equal("The fee was successfully deleted.", Site.Post(screen & "Delete/" & id))
+        Assert.DoesNotContain(name, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J074: a schedule's certificate is refused while the schedule is not effective on its date, added, shown,
+    ''' given a required document, changed and deleted; the template and effective-date lookups answer.</summary>
+    <Fact>
+    Public Sub ScheduleCertificateIsAddedGivenADocumentChangedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), note = "Cert " & TestData.UniqueText()
+        Dim screen = "/CaseManagement/Schedule/" & scheduleID & "/NOACertificate/", tab = "/CaseManagement/Schedule/NOACertificate/" & scheduleID
+        Dim fields = {"CreationDate", "01/05/2027", "EffectiveDate", "01/01/2020", "RequireActiveSchedule", "true", "Notes", note, "CertificateReportTypeID", "2",
+                      "PrintAddress", "0", "Spanish", "false", "Amendment", "false", "IncludeAllChildren", "false"}
+        Assert.Contains("The schedule must be effective in order to generate an NOA/Certificate", Site.Post(screen & "Create", fields))
+        fields(3) = "01/02/2027"
+        Dim shown = Site.Post(screen & "Create", fields)
+        Assert.Contains(note, shown)
+        Dim id = Regex.Match(shown, "NOACertificate/Edit/(\d+)").Groups(1).Value
+        Assert.Contains("""effectiveDate"":""1/1/2027""", Site.GetPage(screen & "GetEffectiveDate?scheduleId=" & scheduleID))
+        Dim text = "Ends care " & TestData.UniqueText(), document = "Form " & TestData.UniqueText()
+        AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderNOATemplate"" (""NOA"", ""NOATermination"", ""Certificate"", ""RequestForDocumentation"", ""TemplateType"", ""Spanish"", ""NOAText"", ""Letter"")
+                                  VALUES (false, true, false, false, 'Term', false, @p0, false)", text)
+        Assert.Contains("Term | " & text, Site.GetPage(screen & "GetNOATemplateListing?NOATypeID=1&Spanish=false"))
+        Dim documentID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderRequiredDocument"" (""ProviderRequiredDocument"") VALUES (@p0) RETURNING ""ProviderRequiredDocumentID""", document).ToString()
+        Assert.Contains(document, Site.GetPage(screen & "RequiredDocumentSelector/" & id))
+        Site.Post(screen & "UpdateDocuments/" & id, "assigned_documents", documentID)
+        Assert.Contains(document, Site.GetPage(screen & "RequiredDocuments/" & id))
+        fields(7) = note & " changed"
+        Assert.Contains(note & " changed", Site.Post(screen & "Update/" & id, fields))
+        Assert.Equal("The certificate was successfully deleted.", Site.Post(screen & "Delete/" & id))
+        Assert.DoesNotContain(note, Site.GetPage(tab))
+    End Sub
 End Class
 
 ''' <summary>Rows the child and provider screen tests make for themselves.</summary>
