@@ -372,6 +372,28 @@ Public Class ChildProviderScreenTests
         Assert.Equal("The certificate was successfully deleted.", Site.Post(screen & "Delete/" & id))
         Assert.DoesNotContain(note, Site.GetPage(tab))
     End Sub
+
+    ''' <summary>A user whose group may not add family compliance records or notices is given the blank New form by
+    ''' FamilyCompliance/Create and FamilyNOA/Create, and nothing is added.</summary>
+    <Fact>
+    Public Sub FamilyComplianceAndNoticeCreateGiveTheNewFormToAUserWhoMayNotAdd()
+        Dim group = "group" & TestData.UniqueText(), logon = "user" & TestData.UniqueText(), familyID = ChildProviderData.NewFamily()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", group, "DisplayLicenseExpirationNotice", "false")
+        Site.Post("/Utilities/Security/GrantAll", "groupName", group)
+        Dim groupID = AttendanceFeeData.Scalar("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", group).ToString()
+        For Each form In {"FamilyReviewForm", "FamilyNOAEditForm"}
+            Dim objectID = AttendanceFeeData.Scalar("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = @p0", form).ToString()
+            Assert.Contains("Add False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", objectID, "propertyType", "Add", "GroupID", groupID))
+        Next
+        Site.Post("/Utilities/User/Create", "Logon", logon, "FirstName", "Test", "LastName", logon, "GroupID", groupID, "DivisionID", "1", "DivisionAdmin", "false",
+                  "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false", "SMSCaseloadOnly", "false", "Password", "Passw0rd1")
+        Dim session As New Net.CookieContainer
+        Dim login = SiteFixture.SignInForm(Site.Fetch(session, "/Authentication/Login", Nothing), "Passw0rd1").Replace("username=" & SiteFixture.AdminLogon, "username=" & logon)
+        Assert.Contains("<h2>Dashboard</h2>", Site.Fetch(session, "/Authentication/Login", login))
+        Assert.Contains("<h2>New FamilyCompliance</h2>", Site.Fetch(session, "/CaseManagement/Family/" & familyID & "/Compliance/Create", SiteFixture.Form("DueDate", "05/01/2026")))
+        Assert.Contains("<h2>New FamilyNOA</h2>", Site.Fetch(session, "/CaseManagement/FamilyNOA/Create?familyID=" & familyID, SiteFixture.Form("NOADate", "01/01/2026")))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = @p0) + (SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = @p0)", familyID)))
+    End Sub
 End Class
 
 ''' <summary>Rows the child and provider screen tests make for themselves.</summary>
