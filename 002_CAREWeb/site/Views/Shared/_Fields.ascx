@@ -7,6 +7,9 @@
     ' "FieldsReadOnly" the values are shown instead.
     Dim audit = New String() {"EntryDate", "EntryUserID", "UpdateDate", "UpdateUserID"}
     Dim showOnly = ViewData("FieldsReadOnly") IsNot Nothing
+    ' On a sub-screen's Add, the parent's key (the longest "<X>ID" whose X begins the controller's name) starts as the parent.
+    Dim parentId = CInt(If(ViewData("parentId"), 0)), screen = CStr(ViewContext.RouteData.Values("controller"))
+    Dim parentKey = If(Model Is Nothing, Nothing, Model.GetType().GetProperties().Select(Function(q) q.Name).Where(Function(n) n.Length > 2 AndAlso n.EndsWith("ID") AndAlso screen.StartsWith(n.Substring(0, n.Length - 2))).OrderByDescending(Function(n) n.Length).FirstOrDefault())
 %>
 <% If Model IsNot Nothing Then %>
 <table class="fields">
@@ -28,6 +31,7 @@
         ElseIf value IsNot Nothing Then
             text = value.ToString()
         End If
+        If parentId <> 0 AndAlso p.Name = parentKey AndAlso (text Is Nothing OrElse text = "0") Then text = parentId.ToString()
         Dim choices = TryCast(ViewData(p.Name), IEnumerable(Of SelectListItem))
         Dim label = System.Text.RegularExpressions.Regex.Replace(p.Name, "(?<=[a-z])(?=[A-Z])", " ")
 %>
