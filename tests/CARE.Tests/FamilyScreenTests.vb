@@ -122,7 +122,7 @@ Public Class FamilyScreenTests
         End Using
     End Function
 
-    ''' <summary>A family sub-screen of the generic kind: a row added through its Create form shows on the family's tab,
+    ''' <summary>A family sub-screen of the generic kind: its Add form starts at the family; a row added through its Create form shows on the family's tab,
     ''' its Update changes it and its Delete removes it.</summary>
     <Theory>
     <InlineData("StatusEntry", "/CaseManagement/Family/{0}/StatusEntry/", "StatusMemo", "StatusID|1|StatusStartDate|01/01/2026")>
@@ -139,6 +139,7 @@ Public Class FamilyScreenTests
         Dim id = AddFamily("Sub" & TestData.UniqueText())
         Dim screen = String.Format(path, id)
         Dim marker = "m" & TestData.UniqueText()
+        Assert.Contains("name=""FamilyID"" type=""text"" value=""" & id & """", Site.GetPage(screen & "Add?parentId=" & id))
         Dim form = {"FamilyID", id.ToString(), markerField, marker}.Concat(fields.Split("|"c)).ToArray()
         Site.Post(screen & "Create?parentId=" & id, form)
 
