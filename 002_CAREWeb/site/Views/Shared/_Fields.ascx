@@ -40,7 +40,9 @@
         <td>
 <%      If showOnly Then %>
             <%= Html.Encode(If(choices IsNot Nothing, choices.Where(Function(c) c.Value = text).Select(Function(c) c.Text).FirstOrDefault(), If(pt Is GetType(Boolean), If(CBool(If(value, False)), "Yes", "No"), text))) %>
-<%      ElseIf choices IsNot Nothing Then %>
+<%      ElseIf choices IsNot Nothing Then
+            ' The select shows the record's value: DropDownList would take ViewData(p.Name), the list itself, as it.
+            If Not ViewData.ModelState.ContainsKey(p.Name) Then ViewData.ModelState.SetModelValue(p.Name, New ValueProviderResult(text, text, Nothing)) %>
             <%= Html.DropDownList(p.Name, choices.Select(Function(c) New SelectListItem With {.Value = c.Value, .Text = c.Text, .Selected = c.Value = text}), "") %>
 <%      ElseIf pt Is GetType(Boolean) Then %>
             <%= Html.CheckBox(p.Name, CBool(If(value, False))) %>

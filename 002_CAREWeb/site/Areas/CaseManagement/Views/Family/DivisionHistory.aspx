@@ -2,6 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <h3>Division history</h3>
-    <p><a href="<%= Url.Action("Add", "FamilyDivisionHistory", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilyDivisionHistory", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
 </asp:Content>

@@ -5,7 +5,7 @@
     <% For Each c In Model %>
     <tr><td><%= c.DueDate.ToShortDateString() %></td><td><%= If(c.Specialist Is Nothing, "", Html.Encode(c.Specialist.Name)) %></td>
         <td><%= Html.Encode(String.Join(", ", c.FamilyComplianceTasks.Select(Function(t) t.ComplianceTask.Name & If(t.CompletionDate.HasValue, " (done " & t.CompletionDate.Value.ToShortDateString() & ")", "")))) %></td>
-        <td><a href="<%= Url.Action("Show", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = c.ID}) %>">Edit</a>
+        <td><a href="<%= Url.Action("Edit", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = c.ID}) %>">Edit</a>
             <form method="post" action="<%= Url.Action("Delete", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = c.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>

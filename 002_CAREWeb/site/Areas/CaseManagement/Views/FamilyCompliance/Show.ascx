@@ -4,7 +4,7 @@
 <% Html.RenderPartial("_ValidationErrors") %>
 <form method="post" action="<%= Url.Action("Update", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = Model.ID}) %>">
     <p><label for="DueDate">Due date</label> <%= Html.TextBox("DueDate", Model.DueDate.ToShortDateString()) %></p>
-    <p><label for="SpecialistID">Specialist</label> <%= Html.DropDownList("SpecialistID", New SelectList(DirectCast(If(ViewData("Specialists"), New SelectList(New CAREData.Specialist() {})), SelectList).Items, "ID", "Name", Model.SpecialistID), "") %></p>
+    <p><label for="SpecialistID">Specialist</label> <%= Html.DropDownList("SpecialistID", New SelectList(DirectCast(If(ViewData("Specialists"), New SelectList(If(Model.Specialist Is Nothing, New CAREData.Specialist() {}, {Model.Specialist}))), SelectList).Items, "ID", "Name", Model.SpecialistID), "") %></p>
     <input type="submit" value="Save" />
 </form>
 <table>
