@@ -6,7 +6,9 @@
 <form method="post" action="<%= Url.Action(If(adding, "Create", "Update"), "FamilyReminder", New With {.Area = "CaseManagement", .familyID = ViewData("FamilyID"), .familyReminderID = If(adding, Nothing, Model.ID)}) %>">
     <input type="hidden" name="SubmitFromAdd" value="<%= adding %>" />
     <input type="hidden" name="SelectTasks" value="<%= If(ViewData("SelectTasks"), "").ToString() %>" />
-    <% Html.RenderPartial("_Fields", Model) %>
+    <% ' A new reminder starts at the family's primary specialist (FamilySpecialistID).
+       If adding AndAlso Model IsNot Nothing AndAlso Model.SpecialistID Is Nothing AndAlso CInt(If(ViewData("FamilySpecialistID"), 0)) > 0 Then Model.SpecialistID = ViewData("FamilySpecialistID")
+       Html.RenderPartial("_Fields", Model) %>
     <p><label for="assigned_tasks">Compliance tasks</label> <input type="text" id="assigned_tasks" name="assigned_tasks" /></p>
     <input type="submit" value="Save" />
 </form>
