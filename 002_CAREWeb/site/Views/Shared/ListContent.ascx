@@ -37,9 +37,10 @@
     <tr>
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>
-            <a href="<%= Url.Action("Show", New With {.id = id, .parentId = ViewData("parentId")}) %>">Show</a>
-            <a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a>
-            <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+            <%-- familyID: the family of a list whose actions take it (FamilyNOA); Edit where the controller has one. --%>
+            <a href="<%= Url.Action("Show", New With {.id = id, .parentId = ViewData("parentId"), .familyID = ViewContext.RouteData.Values("familyID")}) %>">Show</a>
+            <% If ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = "Edit") Then %><a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a><% End If %>
+            <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId"), .familyID = ViewContext.RouteData.Values("familyID")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
         </td>
     </tr>
     <% Next %>
