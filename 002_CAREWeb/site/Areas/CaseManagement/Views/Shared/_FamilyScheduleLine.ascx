@@ -46,4 +46,11 @@
        <input type="submit" value="Save days" /></p>
 </form>
 <% End If %>
+<% Dim sched = If(adding, Nothing, Model.GetType().GetProperty("Family" & k & "Schedule").GetValue(Model, Nothing))
+   If sched IsNot Nothing Then ' The line stays in the working copy until its schedule is saved (Update), from here as it stands. %>
+<form method="post" action="<%= Url.Action("Update", "Family" & k & "Schedule") & "?Header=&family" & k & "ID=" & sched.GetType().GetProperty("Family" & k & "ID").GetValue(sched, Nothing) & "&" & schedKey & "=" & sched.ID %>">
+    <%= Html.Hidden("EffectiveDate", CDate(sched.EffectiveDate).ToShortDateString()) %><%= Html.Hidden("WeeklyHours_Total", sched.WeeklyHours) %><%= Html.Hidden("Memo", sched.Memo) %>
+    <input type="submit" value="Save the schedule with its lines" />
+</form>
+<% End If %>
 <% End If %>
