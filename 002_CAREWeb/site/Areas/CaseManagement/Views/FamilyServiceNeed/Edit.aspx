@@ -3,7 +3,7 @@
     <h2>Edit service need</h2>
     <% Html.RenderPartial("_NeedForm", Model) %>
     <h3>Schedules</h3>
-    <p><%= Html.ActionLink("Add a schedule", "AddSchedule", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}, Nothing) %></p>
+    <p><%= Html.ActionLink("Add a schedule", "AddSchedule", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID, .FamilyID = Model.FamilyID}, Nothing) %></p>
     <% Html.RenderAction("ListContent", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}) %>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>

@@ -8,7 +8,7 @@
 <% Html.RenderPartial("_ValidationErrors") %>
 <form method="post" action="<%= Url.Action(If(adding, "CreateSchedule", "UpdateSchedule")) %>">
     <input type="hidden" name="NeedID" value="<%= needID %>" /><input type="hidden" name="NeedScheduleID" value="<%= Model.ID %>" />
-    <input type="hidden" name="FamilyID" value="<%= If(need Is Nothing, ViewData("FamilyID"), need.FamilyID) %>" />
+    <input type="hidden" name="FamilyID" value="<%= If(need Is Nothing, If(ViewData("FamilyID"), Request.QueryString("FamilyID")), need.FamilyID) %>" />
     <p><label for="EffectiveDate">Effective date</label> <input type="text" id="EffectiveDate" name="EffectiveDate" value="<%= If(adding, "", Model.EffectiveDate.ToShortDateString()) %>" />
        <label for="WeeklyHoursTotal">Weekly hours</label> <input type="text" id="WeeklyHoursTotal" name="WeeklyHoursTotal" value="<%= Model.WeeklyHours %>" />
        <label for="Memo">Memo</label> <input type="text" id="Memo" name="Memo" value="<%= Html.Encode(Model.Memo) %>" /></p>
