@@ -428,6 +428,7 @@ Public Class FamilyScreenTests
         tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
         Assert.DoesNotContain(taskName, tab)
         Assert.DoesNotContain(memo, tab)
+        Assert.Contains("The compliance or its tasks could not be saved.", Site.Post(path & "Create", "DueDate", "05/01/2026", "SpecialistID", ""))
     End Sub
 
     ''' <summary>A service need from its own form: Employment posted as 1 with a contact and a week schedule of one day
@@ -479,6 +480,7 @@ Public Class FamilyScreenTests
         Dim schedule = "Family" & kind & "ScheduleID=" & CInt(Sql("SELECT ""Family" & kind & "ScheduleID"" FROM ""tblFamily" & kind & "Schedule"" WHERE ""Family" & kind & "ID"" = " & parent))
         Dim line = Site.Post("/CaseManagement/Family" & kind & "ScheduleDetail/Create?" & schedule, "Variable", "false", "StartTime", "08:00", "StopTime", "14:00", "Hours", "6", "WeeklyHours", "30")
         Dim lineKey = Regex.Match(line, "Family" & kind & "ScheduleDetailID=\d+").Value
+        Assert.Contains("/Family" & kind & "Schedule/Update?Header=&family" & kind & "ID=" & parent & "&" & schedule, line)
         If kind = "Employment" Then Site.Post("/CaseManagement/FamilyEmploymentScheduleDetail/detailDays?" & schedule & "&" & lineKey, "Mon", "true", "Wed", "true")
         Dim shown = Site.Post(screen & "Update?Header=h&" & parentKey & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "12", "Memo", "second")
         Assert.Contains("<td>08:00</td><td>14:00</td><td>6.0000</td>", shown)
@@ -520,6 +522,7 @@ Public Class FamilyScreenTests
         Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
         Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
         Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
+        Assert.Contains("name=""FamilyID"" value=""" & id & """", Site.GetPage(Link(Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id), "AddSchedule")))
         Assert.Contains("name=""Tue2""", Site.GetPage(screen & "WeekDaysPopup?WeeklySchedule=20&Counter=2"))
         Assert.Contains("name=\u0027Memo\u0027 value=\u0027term\u0027", Site.Post(screen & "CloneScheduleContent", "Memo", "term"))
         Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
@@ -552,6 +555,7 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", division.ToString(), "DivisionTransferDate", "03/01/2026")
         Assert.Equal("1 2026-03-01 " & lastName, Sql("SELECT concat_ws(' ', ""DivisionID"", ""TransferDate""::date, ""PrimaryLastName"") FROM ""tblFamilyDivisionHistory"" WHERE ""FamilyID"" = " & id))
         Assert.Contains("<td>3/1/2026</td><td>" & id & "</td>", Site.GetPage("/CaseManagement/Family/DivisionHistory/" & id))
+        Assert.DoesNotContain("FamilyDivisionHistory/Add", Site.GetPage("/CaseManagement/Family/DivisionHistory/" & id))
     End Sub
 
     ''' <summary>An ST109 provider-vacancy referral under a notice: added (its phone kept as digits), changed and deleted.</summary>
@@ -733,6 +737,7 @@ Public Class FamilyScreenTests
         Dim id = AddFamily(lastName)
         Dim record = AddIncomeRecord(id, "2026-01-01", 100)
         Dim screen = "/CaseManagement/IncomeFee/" & record & "/Income/"
+        Assert.Contains("name=""FamilyIncomeFeeHistoryID"" type=""text"" value=""" & record & """", Site.GetPage(screen & "Add"))
         Assert.Equal("Ann " & lastName, Site.GetPage(screen & "ReturnFamilyMemberName?familyMemberID=1"))
         Dim source = Sql("SELECT ""IncomeSourceID"" FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" = " & record).ToString()
         Site.Post(screen & "Create", "FamilyIncomeFeeHistoryID", record.ToString(), "IncomeSourceID", source, "FamilyMemberID", "1", "FamilyMemberName", "Ann", "IncomeAmount", "2600",
@@ -779,5 +784,55 @@ Public Class FamilyScreenTests
         Site.Post(screen & "Update?Header=h&familySchoolID=" & school & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "0", "Memo", "autumn")
         Assert.Contains("""FamilyschoolID"":" & school, Site.GetPage(screen & "ValidateSchoolSchedule?" & schedule))
         Assert.DoesNotContain("<td>autumn</td>", Site.GetPage(page))
+    End Sub
+
+    ' ---- The tabs' links and forms followed as a user does: the form crawl of the family tabs ----
+
+    ''' <summary>The address of the first link on a page that holds the given text.</summary>
+    Private Shared Function Link(page As String, part As String) As String
+        Return Net.WebUtility.HtmlDecode(Regex.Match(page, "href=""([^""]*" & Regex.Escape(part) & "[^""]*)""").Groups(1).Value)
+    End Function
+
+    ''' <summary>The action of the first form on a page whose action holds the given text.</summary>
+    Private Shared Function FormAction(page As String, part As String) As String
+        Return Net.WebUtility.HtmlDecode(Regex.Match(page, "<form [^>]*action=""([^""]*" & Regex.Escape(part) & "[^""]*)""").Groups(1).Value)
+    End Function
+
+    ''' <summary>A case note and a reminder changed through the Edit link of their tab and the form it opens; a contact's
+    ''' Edit form shows its parent chosen from the family's parents.</summary>
+    <Fact>
+    Public Sub TabEditLinksOpenFormsThatSaveTheirRow()
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Tab" & TestData.UniqueText())
+        Dim note = "Note " & TestData.UniqueText()
+        Site.Post("/CaseManagement/Family/" & id & "/CaseNotes/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/01/2026", "Notes", note)
+        Dim edit = Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/CaseNotes/" & id), "/CaseNotes/Edit"))
+        Site.Post(FormAction(edit, "/CaseNotes/Update"), "FamilyID", id.ToString(), "NotesDate", "01/01/2026", "Notes", note & " changed")
+        Assert.Contains(note & " changed", Site.GetPage("/CaseManagement/Family/CaseNotes/" & id))
+
+        Dim text = "Reminder " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", text, "ComplianceEntry", "false", "SelectTasks", ""}
+        Site.Post("/CaseManagement/Family/" & id & "/Reminders/Create", fields.Concat({"SubmitFromAdd", "True"}).ToArray())
+        edit = Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/Reminders/" & id), "/Reminders/Edit"))
+        fields(5) = text & " changed"
+        Assert.Contains("The reminder was successfully updated!", Site.Post(FormAction(edit, "/Reminders/Update"), fields.Concat({"SubmitFromAdd", "False"}).ToArray()))
+
+        Site.Post("/CaseManagement/FamilyContact/Create?parentId=" & id, "FamilyID", id.ToString(), "ParentTypeID", "2", "ContactTypeID", "1", "Detail", "(555) 123-4567")
+        Assert.Contains("<option selected=""selected"" value=""2"">", Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/Contact/" & id), "FamilyContact/Edit")))
+    End Sub
+
+    ''' <summary>A notice opened from its tab's Show link (no Edit action) is changed through the form that page shows.</summary>
+    <Fact>
+    Public Sub NoticeIsChangedFromItsTabLink()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Dim text = "Notice " & TestData.UniqueText()
+        Dim fields = {"FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", text, "FamilyNOATypeID", "5"}
+        Site.Post("/CaseManagement/FamilyNOA/Create", fields)
+        Dim tab = Site.GetPage("/CaseManagement/Family/NOA/" & id)
+        Assert.DoesNotContain("FamilyNOA/Edit", tab)
+        fields(9) = text & " changed"
+        Assert.Contains("The family NOA was successfully saved!", Site.Post(FormAction(Site.GetPage(Link(tab, "FamilyNOA/Show")), "FamilyNOA/Update"), fields))
+        Assert.Contains(text & " changed", Site.GetPage("/CaseManagement/Family/NOA/" & id))
     End Sub
 End Class
