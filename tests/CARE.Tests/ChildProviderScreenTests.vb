@@ -313,8 +313,9 @@ Public Class ChildProviderScreenTests
         Dim fields = {"ScheduleID", scheduleID.ToString(), "DueDate", "05/01/2027", "SubmitFromAdd", "True", "SpecialistID", ""}
         Assert.Contains("You must select a specialist.", Site.Post(screen & "Create?parentId=" & scheduleID, fields))
         fields(7) = specialist
-        Dim id = Regex.Match(Site.Post(screen & "Create?parentId=" & scheduleID, fields), "ScheduleCompliance/Update/(\d+)").Groups(1).Value
-        Dim selector = screen & "TaskSelector?ScheduleID=" & scheduleID & "&ScheduleComplianceID=" & id
+        Dim edit = Site.Post(screen & "Create?parentId=" & scheduleID, fields)
+        Dim id = Regex.Match(edit, "ScheduleCompliance/Update/(\d+)").Groups(1).Value
+        Dim selector = Net.WebUtility.HtmlDecode(Regex.Match(edit, "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value)
         Assert.Contains(taskName, Site.GetPage(selector))
         Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
         Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")
@@ -364,7 +365,8 @@ Public Class ChildProviderScreenTests
                                   VALUES (false, true, false, false, 'Term', false, @p0, false)", text)
         Assert.Contains("Term | " & text, Site.GetPage(screen & "GetNOATemplateListing?NOATypeID=1&Spanish=false"))
         Dim documentID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderRequiredDocument"" (""ProviderRequiredDocument"") VALUES (@p0) RETURNING ""ProviderRequiredDocumentID""", document).ToString()
-        Assert.Contains(document, Site.GetPage(screen & "RequiredDocumentSelector/" & id))
+        Dim selector = Regex.Match(Site.GetPage(screen & "Edit/" & id), "href=""([^""]+RequiredDocumentSelector[^""]+)""").Groups(1).Value
+        Assert.Contains(document, Site.GetPage(selector))
         Site.Post(screen & "UpdateDocuments/" & id, "assigned_documents", documentID)
         Assert.Contains(document, Site.GetPage(screen & "RequiredDocuments/" & id))
         fields(7) = note & " changed"

@@ -1,2 +1,3 @@
 <%@ Page Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
-<asp:Content ContentPlaceHolderID="MainContent" runat="server"><% Html.RenderPartial("_ComplianceForm", Model) %></asp:Content>
+<asp:Content ContentPlaceHolderID="MainContent" runat="server"><% Html.RenderPartial("_ComplianceForm", Model) %>
+<p><a href="<%= Url.Action("TaskSelector", New With {.ScheduleID = ViewData("parentId"), .ScheduleComplianceID = Model.ID}) %>">Tasks</a></p><% Html.RenderAction("ListContent", "ScheduleComplianceTask", New With {.parentId = Model.ID}) %></asp:Content>

@@ -1,0 +1,8 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%-- What ScheduleNOACertificateController.Create reads beside the certificate (SelectDocuments, handed on to Show;
+     DisplayReportAfterSave), and on the Edit form the way to the certificate's required documents. --%>
+<p><label for="SelectDocuments">SelectDocuments</label> <%= Html.TextBox("SelectDocuments", ViewData("SelectDocuments")) %>
+   <label for="DisplayReportAfterSave">DisplayReportAfterSave</label> <%= Html.TextBox("DisplayReportAfterSave", TempData("DisplayReportAfterSave")) %></p>
+<% If Model IsNot Nothing AndAlso CInt(Model.ID) <> 0 Then %>
+<p><a href="<%= Url.Action("RequiredDocumentSelector", New With {.id = Model.ID}) %>">Required documents</a></p>
+<% End If %>
