@@ -548,8 +548,7 @@ $$;
 
 -- ChildProgramScheduleRepository.List / Find (the child's program tab): the child's schedules, one row a payment
 -- type (R regular, V vacation) and program of their weekly rows (a schedule without rows once), with those rows'
--- weekly hours (criChildID is the child for List and the schedule for Find; on criEffectiveDate only the
--- schedules in effect then), newest first.
+-- weekly hours (on criEffectiveDate only the schedules in effect then), newest first.
 CREATE OR REPLACE FUNCTION "ChildProgramSchedules"("criChildID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("ScheduleID" integer, "DisplayID" integer, "ProviderName" text, "ProviderNameDisplay" text, "StartDate" timestamp,
     "StopDate" timestamp, "StartDateFormatted" text, "StopDateFormatted" text, "WeeklyHours" text, "PaymentType" text,
@@ -561,7 +560,7 @@ LANGUAGE sql STABLE AS $$
     FROM "tblSchedule" s JOIN "tblProvider" p ON p."ProviderID" = s."ProviderID"
     LEFT JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     LEFT JOIN "tblProgram" pr ON pr."ProgramID" = d."ProgramID" LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
-    WHERE (s."ChildID" = "criChildID" OR s."ScheduleID" = "criChildID")
+    WHERE s."ChildID" = "criChildID"
       AND ("criEffectiveDate" IS NULL OR (coalesce(s."StartDate", '-infinity') <= "criEffectiveDate" AND coalesce(s."StopDate", 'infinity') >= "criEffectiveDate"))
     GROUP BY s."ScheduleID", p."ProviderID", pt."PaymentTypeCode", d."ProgramID", pr."ProgramName"
     ORDER BY s."StartDate" DESC NULLS LAST, s."ScheduleID" DESC, pt."PaymentTypeCode", pr."ProgramName"
