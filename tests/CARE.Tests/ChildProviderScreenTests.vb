@@ -373,6 +373,230 @@ Public Class ChildProviderScreenTests
         Assert.Contains("The log note record was successfully deleted.", Site.Post(notes & "Delete/" & noteID))
         Assert.DoesNotContain(note, Site.GetPage(notes & "List"))
     End Sub
+
+    ''' <summary>J059: a GAIN number added on the provider's GAIN screen is changed and deleted there.</summary>
+    <Fact>
+    Public Sub GAINNumberIsChangedAndDeleted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/Provider/" & providerID & "/GAIN/", tab = "/CaseManagement/Provider/GAIN/" & providerID, number = "G" & TestData.UniqueText()
+        Site.Post(path & "Create", "ProviderID", providerID.ToString(), "GAINNumber", number)
+        Dim id = Regex.Match(Site.GetPage(tab), "GAIN/Edit/(\d+)").Groups(1).Value
+        Site.Post(path & "Update/" & id, "ProviderID", providerID.ToString(), "GAINNumber", number & "x")
+        Assert.Contains("<td>" & number & "x</td>", Site.GetPage(tab))
+        Assert.Contains("successfully deleted", Site.Post(path & "Delete/" & id))
+        Assert.DoesNotContain(number, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J060: a garnishment is added (shown as a percentage), changed to an amount, and its list counts what its
+    ''' ledger lines have paid the payee.</summary>
+    <Fact>
+    Public Sub GarnishmentIsAddedChangedAndCountsWhatItDeducted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/Provider/" & providerID & "/Garnishments/"
+        Dim fields = {"ProviderID", providerID.ToString(), "GarnishmentType", "1", "GarnishmentRate", "10", "GarnishmentTotal", "500",
+                      "StartDate", "01/01/2027", "StopDate", "12/31/2027", "PayTo", providerID.ToString()}
+        Dim shown = Site.Post(path & "Create", fields)
+        Assert.Contains("10.00%", shown)
+        Dim id = CInt(Regex.Match(shown, "Garnishments/Edit/(\d+)").Groups(1).Value)
+        fields(3) = "2" : fields(5) = "40"
+        Assert.Contains("$40.00", Site.Post(path & "Update/" & id, fields))
+        AttendanceFeeData.Execute("INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"",
+            ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"",
+            ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"") VALUES ('1990-01-01', 0, 0, 0, @p0, @p1, '1990-01-01', '1990-01-01', 0, 0, 0, 25, 1, 25, false, 1, false, false, false, 0,
+            false, false, false, false)", providerID, id)
+        Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
+    End Sub
+
+    ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
+    ''' kept), found by the search and deleted.</summary>
+    <Fact>
+    Public Sub ProviderDocumentIsUploadedServedFoundAndDeleted()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim category As New DocumentCategory With {.Name = "Licenses", .Code = "LI"}
+        Using db As New CAREEntities
+            db.DocumentCategories.AddObject(category)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/ProviderLaserficheDocument/", parent = "?parentId=" & providerID, text = "scan " & TestData.UniqueText()
+        Assert.Contains("name=""Filepath""", Site.GetPage(path & "Add" & parent))
+        Dim files As New FamilyScreenTests(Site)
+        Dim fields = {"ProviderID", providerID.ToString(), "Date", "03/01/2026", "Description", "March license", "DocumentCategoryID", category.ID.ToString()}
+        Dim id = Regex.Match(files.PostFile(path & "Create" & parent, "Filepath", text, fields), "providerDocumentID=(\d+)").Groups(1).Value
+        Assert.Equal(text, Site.GetPage(path & "ShowDocument?providerDocumentID=" & id))
+        fields(5) = "April license"
+        files.PostFile(path & "Update/" & id & parent, "Filepath", Nothing, fields)
+        Assert.Equal(text, Site.GetPage(path & "ShowDocument?providerDocumentID=" & id))
+        Assert.Contains("<td>April license</td>", Site.GetPage(path & "ListBySearchQuery" & parent & "&query=,licenses,april"))
+        Site.Post(path & "Delete/" & id & parent)
+        Assert.DoesNotContain("April license", Site.GetPage("/CaseManagement/Provider/Documents/" & providerID))
+    End Sub
+
+    ''' <summary>J065: an RMR payment alert added for a child at the provider lists for them, and by the dates it spans.</summary>
+    <Fact>
+    Public Sub RMRPaymentAlertIsAddedAndListedByItsDates()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim path = "/CaseManagement/ProviderPaymentRMRAlert/", who = "childID=" & childID & "&providerID=" & providerID, text = "Above RMR " & TestData.UniqueText()
+        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", Site.GetPage(path & "AddAlert?" & who))
+        Site.Post(path & "Create", "ProviderID", providerID.ToString(), "ChildID", childID.ToString(), "StartDate", "01/01/2027", "StopDate", "01/31/2027", "Description", text)
+        Assert.Contains(text, Site.GetPage(path & "ListAlert?" & who))
+        Assert.Contains(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=01/15/2027&stopDate=02/28/2027"))
+        Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))
+    End Sub
+
+    ''' <summary>J066: a provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
+    ''' it answers the reminder's completion date.</summary>
+    <Fact>
+    Public Sub ProviderReminderIsAddedChangedAndGivenATask()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim specialist As New Specialist With {.FirstName = "Sam", .Active = True}
+        Dim task As New ComplianceTask With {.Name = "Inspection " & TestData.UniqueText(), .Provider = True}
+        Using db As New CAREEntities
+            db.Specialists.AddObject(specialist)
+            db.ComplianceTasks.AddObject(task)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/ProviderReminder/", parent = "?parentId=" & providerID, text = "Reminder " & TestData.UniqueText()
+        Dim add = Site.GetPage(path & "Add" & parent)
+        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", add)
+        Assert.Contains("name=""SubmitFromAdd"" type=""hidden"" value=""True""", add)
+        Dim fields = {"ProviderID", providerID.ToString(), "SpecialistID", "", "DueDate", "05/01/2027", "CompletionDate", "", "Description", text,
+                      "ComplianceEntry", "false", "SubmitFromAdd", "True", "SelectTasks", ""}
+        Assert.Contains("You must select a specialist.", Site.Post(path & "Create" & parent, fields))
+        fields(3) = specialist.ID.ToString()
+        Dim id = CInt(Regex.Match(Site.Post(path & "Create" & parent, fields), "ProviderReminder/Update/(\d+)").Groups(1).Value)
+        fields(7) = "06/01/2027" : fields(13) = "False"
+        Assert.Contains("successfully updated", Site.Post(path & "Update/" & id & parent, fields))
+        Assert.Contains("<td>6/1/2027</td><td>" & text & "</td>", Site.GetPage("/CaseManagement/Provider/Reminder/" & providerID))
+        Assert.Contains("value=""" & task.ID & """", Site.GetPage(path & "TaskSelector?providerID=" & providerID & "&ProviderComplianceID=" & id))
+        Site.Post(path & "UpdateTasks?providerID=" & providerID & "&ProviderComplianceID=" & id, "assigned_tasks", task.ID.ToString())
+        Using db As New CAREEntities
+            Dim given = db.ProviderComplianceTasks.Single(Function(t) t.ProviderComplianceID = id)
+            Assert.Equal(task.ID, given.ComplianceTaskID)
+            Assert.Contains("""completionDate"":""6/1/2027""", Site.GetPage(path & "RequeryCompletionDate?providerComplianceTaskID=" & given.ID))
+        End Using
+    End Sub
+
+    ''' <summary>J067: opening Add makes the provider's request for documentation; its template and notes are saved, a required
+    ''' document assigned, and FindTemplate tells its template a letter.</summary>
+    <Fact>
+    Public Sub RequestForDocumentationIsMadeWithItsTemplateAndDocument()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim template As New ProviderNOATemplate With {.TemplateType = "Letter", .NOAText = "Dear provider", .Letter = True}
+        Dim document As New ProviderRequiredDocument With {.Name = "License " & TestData.UniqueText()}
+        Using db As New CAREEntities
+            db.ProviderNOATemplates.AddObject(template)
+            db.ProviderRequiredDocuments.AddObject(document)
+            db.SaveChanges()
+        End Using
+        Dim path = "/CaseManagement/Provider/" & providerID & "/RequestForDocumentation/", notes = "Send " & TestData.UniqueText()
+        Dim id = Regex.Match(Site.GetPage(path & "Add"), "RequestForDocumentation/Edit/(\d+)").Groups(1).Value
+        Site.Post(path & "Update/" & id, "CreationDate", "01/02/2027", "EffectiveDate", "01/02/2027", "Notes", notes, "PrintAddress", "2", "Spanish", "false",
+                  "TemplateTypeID", "2", "TemplateID", template.ID.ToString())
+        Assert.Contains("<td>" & notes & "</td><td>2</td><td></td><td></td><td>" & template.ID & "</td>", Site.GetPage("/CaseManagement/Provider/RequestForDocumentation/" & providerID))
+        Assert.Contains("""letter"":1", Site.GetPage(path & "FindTemplate?TemplateID=" & template.ID))
+        Site.Post(path & "UpdateDocuments/" & id, "assigned_documents", document.ID.ToString())
+        Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", Site.GetPage(path & "RequiredDocuments/" & id))
+    End Sub
+
+    ''' <summary>A new schedule of a new child with a new provider; its ID.</summary>
+    Private Function NewScheduleOfANewChild() As Integer
+        Return ChildProviderData.NewSchedule(Site, ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()),
+                                             ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
+    End Function
+
+    ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task
+    ''' selector, changed (a record with a task), its task marked complete, and deleted.</summary>
+    <Fact>
+    Public Sub ScheduleComplianceIsAddedGivenATaskCompletedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), screen = "/CaseManagement/ScheduleCompliance/"
+        Dim specialist = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""Active"") VALUES ('Sam', true) RETURNING ""SpecialistID""").ToString()
+        Dim taskName = "Task " & TestData.UniqueText()
+        Dim task = AttendanceFeeData.Scalar("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES (@p0, false, false, true) RETURNING ""ComplianceTaskID""", taskName).ToString()
+        Dim fields = {"ScheduleID", scheduleID.ToString(), "DueDate", "05/01/2027", "SubmitFromAdd", "True", "SpecialistID", ""}
+        Assert.Contains("You must select a specialist.", Site.Post(screen & "Create?parentId=" & scheduleID, fields))
+        fields(7) = specialist
+        Dim id = Regex.Match(Site.Post(screen & "Create?parentId=" & scheduleID, fields), "ScheduleCompliance/Update/(\d+)").Groups(1).Value
+        Dim selector = screen & "TaskSelector?ScheduleID=" & scheduleID & "&ScheduleComplianceID=" & id
+        Assert.Contains(taskName, Site.GetPage(selector))
+        Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
+        Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")
+        Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")
+                                              WHERE c.""ScheduleComplianceID"" = @p0 AND c.""DueDate"" = '2027-05-15'", CInt(id)).ToString()
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", Site.Post("/CaseManagement/ScheduleComplianceTask/MarkComplete?scheduleComplianceTaskID=" & taskID))
+        Assert.Contains("""completionDate"":""""", Site.GetPage(screen & "RequeryCompletionDate?scheduleComplianceTaskID=" & taskID))
+        Dim tab = "/CaseManagement/Schedule/Compliance/" & scheduleID
+        Assert.Contains(screen & "Edit/" & id & "?", Site.GetPage(tab))
+        Assert.Equal("The Schedule compliance was successfully deleted.", Site.Post(screen & "Delete/" & id & "?parentId=" & scheduleID))
+        Assert.DoesNotContain(screen & "Edit/" & id & "?", Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J073: a schedule's fixed fee is refused without a description, added, listed, changed and deleted.</summary>
+    <Fact>
+    Public Sub ScheduleFixedFeeIsAddedChangedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), name = "Fee " & TestData.UniqueText()
+        Dim screen = "/CaseManagement/Schedule/" & scheduleID & "/FixedFees/", tab = "/CaseManagement/Schedule/FixedFees/" & scheduleID
+        Dim fields = {"ScheduleID", scheduleID.ToString(), "FeeDate", "02/01/2027", "Description", "", "Amount", "25", "AppliesTo", "1", "Recurrence", "0", "PaidByParent", "false"}
+        Assert.Contains("You must enter a description.", Site.Post(screen & "Create", fields))
+        fields(5) = name
+        Site.Post(screen & "Create", fields)
+        Dim id = Regex.Match(Site.GetPage(tab), "FixedFees/Edit/(\d+)").Groups(1).Value
+        fields(7) = "30"
+        Site.Post(screen & "Update/" & id, fields)
+        Assert.Equal(30D, CDec(AttendanceFeeData.Scalar("SELECT ""FeeAmount"" FROM ""tblScheduleFee"" WHERE ""ScheduleFeeID"" = @p0 AND ""FeeDescription"" = @p1", CInt(id), name)))
+        Assert.Equal("The fee was successfully deleted.", Site.Post(screen & "Delete/" & id))
+        Assert.DoesNotContain(name, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J074: a schedule's certificate is refused while the schedule is not effective on its date, added, shown,
+    ''' given a required document, changed and deleted; the template and effective-date lookups answer.</summary>
+    <Fact>
+    Public Sub ScheduleCertificateIsAddedGivenADocumentChangedAndDeleted()
+        Dim scheduleID = NewScheduleOfANewChild(), note = "Cert " & TestData.UniqueText()
+        Dim screen = "/CaseManagement/Schedule/" & scheduleID & "/NOACertificate/", tab = "/CaseManagement/Schedule/NOACertificate/" & scheduleID
+        Dim fields = {"CreationDate", "01/05/2027", "EffectiveDate", "01/01/2020", "RequireActiveSchedule", "true", "Notes", note, "CertificateReportTypeID", "2",
+                      "PrintAddress", "0", "Spanish", "false", "Amendment", "false", "IncludeAllChildren", "false"}
+        Assert.Contains("The schedule must be effective in order to generate an NOA/Certificate", Site.Post(screen & "Create", fields))
+        fields(3) = "01/02/2027"
+        Dim shown = Site.Post(screen & "Create", fields)
+        Assert.Contains(note, shown)
+        Dim id = Regex.Match(shown, "NOACertificate/Edit/(\d+)").Groups(1).Value
+        Assert.Contains("""effectiveDate"":""1/1/2027""", Site.GetPage(screen & "GetEffectiveDate?scheduleId=" & scheduleID))
+        Dim text = "Ends care " & TestData.UniqueText(), document = "Form " & TestData.UniqueText()
+        AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderNOATemplate"" (""NOA"", ""NOATermination"", ""Certificate"", ""RequestForDocumentation"", ""TemplateType"", ""Spanish"", ""NOAText"", ""Letter"")
+                                  VALUES (false, true, false, false, 'Term', false, @p0, false)", text)
+        Assert.Contains("Term | " & text, Site.GetPage(screen & "GetNOATemplateListing?NOATypeID=1&Spanish=false"))
+        Dim documentID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderRequiredDocument"" (""ProviderRequiredDocument"") VALUES (@p0) RETURNING ""ProviderRequiredDocumentID""", document).ToString()
+        Assert.Contains(document, Site.GetPage(screen & "RequiredDocumentSelector/" & id))
+        Site.Post(screen & "UpdateDocuments/" & id, "assigned_documents", documentID)
+        Assert.Contains(document, Site.GetPage(screen & "RequiredDocuments/" & id))
+        fields(7) = note & " changed"
+        Assert.Contains(note & " changed", Site.Post(screen & "Update/" & id, fields))
+        Assert.Equal("The certificate was successfully deleted.", Site.Post(screen & "Delete/" & id))
+        Assert.DoesNotContain(note, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>A user whose group may not add family compliance records or notices is given the blank New form by
+    ''' FamilyCompliance/Create and FamilyNOA/Create, and nothing is added.</summary>
+    <Fact>
+    Public Sub FamilyComplianceAndNoticeCreateGiveTheNewFormToAUserWhoMayNotAdd()
+        Dim group = "group" & TestData.UniqueText(), logon = "user" & TestData.UniqueText(), familyID = ChildProviderData.NewFamily()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", group, "DisplayLicenseExpirationNotice", "false")
+        Site.Post("/Utilities/Security/GrantAll", "groupName", group)
+        Dim groupID = AttendanceFeeData.Scalar("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", group).ToString()
+        For Each form In {"FamilyReviewForm", "FamilyNOAEditForm"}
+            Dim objectID = AttendanceFeeData.Scalar("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = @p0", form).ToString()
+            Assert.Contains("Add False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", objectID, "propertyType", "Add", "GroupID", groupID))
+        Next
+        Site.Post("/Utilities/User/Create", "Logon", logon, "FirstName", "Test", "LastName", logon, "GroupID", groupID, "DivisionID", "1", "DivisionAdmin", "false",
+                  "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false", "SMSCaseloadOnly", "false", "Password", "Passw0rd1")
+        Dim session As New Net.CookieContainer
+        Dim login = SiteFixture.SignInForm(Site.Fetch(session, "/Authentication/Login", Nothing), "Passw0rd1").Replace("username=" & SiteFixture.AdminLogon, "username=" & logon)
+        Assert.Contains("<h2>Dashboard</h2>", Site.Fetch(session, "/Authentication/Login", login))
+        Assert.Contains("<h2>New FamilyCompliance</h2>", Site.Fetch(session, "/CaseManagement/Family/" & familyID & "/Compliance/Create", SiteFixture.Form("DueDate", "05/01/2026")))
+        Assert.Contains("<h2>New FamilyNOA</h2>", Site.Fetch(session, "/CaseManagement/FamilyNOA/Create?familyID=" & familyID, SiteFixture.Form("NOADate", "01/01/2026")))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = @p0) + (SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = @p0)", familyID)))
+    End Sub
 End Class
 
 ''' <summary>Rows the child and provider screen tests make for themselves.</summary>
