@@ -68,7 +68,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J057: a provider is added (a missing provider type refused) and its general and program tabs save.</summary>
+    ''' <summary>J057: a provider is added (a missing provider type refused), its general and program tabs save, it is found by the search and renamed, and its tabs open.</summary>
     <Fact>
     Public Sub ProviderIsAddedAndItsTabsSave()
         Dim name = "Provider " & TestData.UniqueText()
@@ -98,7 +98,7 @@ Public Class ChildProviderScreenTests
         Next
     End Sub
 
-    ''' <summary>J053, J054: a teacher is added to the provider's classroom, and its Monday copied to the week's other weekdays.</summary>
+    ''' <summary>J053, J054: a teacher is added to the provider's classroom and edited (a stop date before its start refused), its Monday copied to the week's other weekdays, and the teacher deleted.</summary>
     <Fact>
     Public Sub TeacherIsAddedToAClassroomAndItsDayCopiedToTheWeek()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
