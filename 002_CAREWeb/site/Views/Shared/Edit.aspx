@@ -1,7 +1,10 @@
 <%@ Page Title="Edit" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Edit <%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
-    <form method="post" action="<%= Url.Action("Update", New With {.id = ViewContext.RouteData.Values("id"), .parentId = ViewData("parentId")}) %>">
+    <% ' Update takes the row's key by the name the route gives it (id, or childAbsenceID ...).
+       Dim values = New RouteValueDictionary(ViewContext.RouteData.Values)
+       values("parentId") = If(ViewData("parentId"), values("parentId")) %>
+    <form method="post" action="<%= Url.Action("Update", values) %>">
         <% Html.RenderPartial("_Fields", Model)
            If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields") %>
         <input type="submit" value="Save" />

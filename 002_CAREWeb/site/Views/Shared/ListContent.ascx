@@ -18,6 +18,10 @@
     End If
     ' The row's id: its ID property, else the first property named ...ID (list items such as ProgramID).
     Dim keyName = If(itemType Is Nothing OrElse itemType.GetProperty("ID") IsNot Nothing, "ID", itemType.GetProperties().Select(Function(p) p.Name).FirstOrDefault(Function(n) n.EndsWith("ID")))
+    ' The row's key goes by the name the controller's Edit takes it (childAbsenceID where its route names it so), else id.
+    Dim keyParam = CStr(ViewContext.RouteData.Values("controller")) & "ID"
+    If Not ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = "Edit" AndAlso m.GetParameters().Any(Function(q) String.Equals(q.Name, keyParam, StringComparison.OrdinalIgnoreCase))) Then keyParam = "id"
+    Dim Row = Function(id As String) New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}}
     Dim Cell As Func(Of Object, String, String) =
         Function(item, name)
             Dim p = item.GetType().GetProperty(name)
@@ -37,9 +41,9 @@
     <tr>
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>
-            <a href="<%= Url.Action("Show", New With {.id = id, .parentId = ViewData("parentId")}) %>">Show</a>
-            <a href="<%= Url.Action("Edit", New With {.id = id, .parentId = ViewData("parentId")}) %>">Edit</a>
-            <form method="post" action="<%= Url.Action("Delete", New With {.id = id, .parentId = ViewData("parentId")}) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+            <a href="<%= Url.Action("Show", Row(id)) %>">Show</a>
+            <a href="<%= Url.Action("Edit", Row(id)) %>">Edit</a>
+            <form method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
         </td>
     </tr>
     <% Next %>
