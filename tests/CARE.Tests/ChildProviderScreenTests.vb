@@ -274,6 +274,11 @@ Public Class ChildProviderScreenTests
         Using db As New CAREEntities
             Assert.Equal(1, db.ChildAbsences.Count(Function(a) a.ChildID = childID))
         End Using
+        ' The tab's Edit link opens the row, and its form saves by the key name the absence route takes (form crawl).
+        Dim edit = Regex.Match(Site.GetPage("/CaseManagement/Child/Absences/" & childID), "href=""([^""]*/Absences/Edit/\d+)""").Groups(1).Value
+        Dim update = Regex.Match(Site.GetPage(edit), "<form method=""post"" action=""([^""]*)""").Groups(1).Value
+        Assert.Contains("1/9/2027", Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/09/2027"))
+        Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
         Dim check = Function(stopDate As String) Site.Post("/CaseManagement/Child/" & childID & "/Absences/ValidateAbsence", "ID", "0", "ChildID", childID.ToString(),
                                                           "AbsenceTypeID", typeID.ToString(), "StartDate", "01/06/2027", "StopDate", stopDate)
         ChildProviderData.WithOption("MaximumBestInterestDays", "3",
@@ -362,6 +367,9 @@ Public Class ChildProviderScreenTests
             classroomID = db.Classrooms.Single(Function(c) c.ProviderID = providerID).ID
         End Using
         Dim notes = "/CaseManagement/Classroom/" & classroomID & "/LogNotes/"
+        ' The classroom page offers its log notes; their Add form starts at the classroom (form crawl).
+        Assert.Contains(notes & "Add", Site.GetPage("/CaseManagement/Provider/" & providerID & "/Classroom/Show/" & classroomID))
+        Assert.Contains("name=""ClassroomID"" type=""text"" value=""" & classroomID & """", Site.GetPage(notes & "Add"))
         Dim note = "Note " & TestData.UniqueText()
         Assert.Contains("You must enter a log date.", Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", ""))
         Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", "01/03/2027")
