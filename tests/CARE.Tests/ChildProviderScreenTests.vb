@@ -190,7 +190,10 @@ Public Class ChildProviderScreenTests
             Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
             Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
             ' The child has no program: the row's form still opens (the schedule's program is then 0).
-            Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
+            Dim rowForm = Site.GetPage(route & "0/Add/01")
+            Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", rowForm)
+            ' The row starts with the payment type of the route's code (else a saved row is listed under none).
+            Assert.Contains("name=""PaymentTypeID"" type=""text"" value=""" & regularID & """", rowForm)
             Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
             ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).

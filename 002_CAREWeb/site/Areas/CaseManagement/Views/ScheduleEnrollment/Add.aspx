@@ -1,13 +1,14 @@
 <%@ Page Title="New schedule row" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.ScheduleDetailTemp)" %>
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
-<%-- The row's fields, as ScheduleEnrollmentController.BindModel binds them. --%>
+<%-- The row's fields, as ScheduleEnrollmentController.BindModel binds them; a value the controller puts into ViewData
+     (PaymentTypeID, from the route's payment type code) starts the field. --%>
 <h2>New schedule row (schedule <%= ViewData("parentId") %>, payment type <%= ViewData("PaymentTypeCode") %>)</h2>
 <% Dim V = Function(n As String) GetType(CAREData.ScheduleDetailTemp).GetProperty(n).GetValue(Model, Nothing) %>
 <form method="post" action="<%= Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0), .action = "Create", .paymentTypeCode = ViewData("PaymentTypeCode")}) %>">
 <%= Html.Hidden("ScheduleID", ViewData("parentId")) %>
 <table>
 <% For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
-<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, V(f)) %></td></tr>
+<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(ViewData(f), V(f))) %></td></tr>
 <% Next %>
 <% For Each f In {"Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee"} %>
 <tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.CheckBox(f, CBool(If(V(f), False))) %></td></tr>
