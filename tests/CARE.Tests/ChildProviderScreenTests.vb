@@ -529,6 +529,7 @@ Public Class ChildProviderScreenTests
         fields(7) = specialist
         Dim id = Regex.Match(Site.Post(screen & "Create?parentId=" & scheduleID, fields), "ScheduleCompliance/Update/(\d+)").Groups(1).Value
         Dim selector = screen & "TaskSelector?ScheduleID=" & scheduleID & "&ScheduleComplianceID=" & id
+        Assert.Contains(selector, Site.GetPage(screen & "Edit/" & id & "?parentId=" & scheduleID))
         Assert.Contains(taskName, Site.GetPage(selector))
         Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
         Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")

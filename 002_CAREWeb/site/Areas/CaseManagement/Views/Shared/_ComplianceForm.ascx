@@ -9,3 +9,10 @@
     <label for="SelectTasks">SelectTasks</label> <%= Html.TextBox("SelectTasks", ViewData("SelectTasks")) %>
     <input type="submit" value="Save" />
 </form>
+<% ' A saved record's tasks are chosen on the controller's TaskSelector (its parent's key, then the record's ID).
+   Dim selector = ViewContext.Controller.GetType().GetMethod("TaskSelector")
+   If Not isAdd AndAlso selector IsNot Nothing Then
+       Dim keys = selector.GetParameters()
+       Dim parentKey = Model.GetType().GetProperty(keys(0).Name, Reflection.BindingFlags.IgnoreCase Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance) %>
+<p><a href="<%= Url.Action("TaskSelector", New RouteValueDictionary From {{keys(0).Name, parentKey.GetValue(Model, Nothing)}, {keys(1).Name, Model.ID}}) %>">Tasks</a></p>
+<% End If %>
