@@ -273,7 +273,8 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
             typeID = type.ID
         End Using
-        Site.Post("/CaseManagement/Child/" & childID & "/Absences/Create", "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
+        Dim created = Site.Post("/CaseManagement/Child/" & childID & "/Absences/Create", "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
+        Assert.Matches("href=""/CaseManagement/Child/" & childID & "/Absences/Edit/\d+""", created)
         Using db As New CAREEntities
             Assert.Equal(1, db.ChildAbsences.Count(Function(a) a.ChildID = childID))
         End Using
