@@ -190,7 +190,10 @@ Public Class ChildProviderScreenTests
             Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
             Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
             ' The child has no program: the row's form still opens (the schedule's program is then 0).
-            Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", Site.GetPage(route & "0/Add/01"))
+            Dim rowForm = Site.GetPage(route & "0/Add/01")
+            Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", rowForm)
+            ' The row starts with the payment type of the route's code (else a saved row is listed under none).
+            Assert.Contains("name=""PaymentTypeID"" type=""text"" value=""" & regularID & """", rowForm)
             Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
             ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
@@ -270,10 +273,16 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
             typeID = type.ID
         End Using
-        Site.Post("/CaseManagement/Child/" & childID & "/Absences/Create", "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
+        Dim created = Site.Post("/CaseManagement/Child/" & childID & "/Absences/Create", "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
+        Assert.Matches("href=""/CaseManagement/Child/" & childID & "/Absences/Edit/\d+""", created)
         Using db As New CAREEntities
             Assert.Equal(1, db.ChildAbsences.Count(Function(a) a.ChildID = childID))
         End Using
+        ' The tab's Edit link opens the row, and its form saves by the key name the absence route takes (form crawl).
+        Dim edit = Regex.Match(Site.GetPage("/CaseManagement/Child/Absences/" & childID), "href=""([^""]*/Absences/Edit/\d+)""").Groups(1).Value
+        Dim update = Regex.Match(Site.GetPage(edit), "<form method=""post"" action=""([^""]*)""").Groups(1).Value
+        Assert.Contains("1/9/2027", Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/09/2027"))
+        Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
         Dim check = Function(stopDate As String) Site.Post("/CaseManagement/Child/" & childID & "/Absences/ValidateAbsence", "ID", "0", "ChildID", childID.ToString(),
                                                           "AbsenceTypeID", typeID.ToString(), "StartDate", "01/06/2027", "StopDate", stopDate)
         ChildProviderData.WithOption("MaximumBestInterestDays", "3",
@@ -362,6 +371,9 @@ Public Class ChildProviderScreenTests
             classroomID = db.Classrooms.Single(Function(c) c.ProviderID = providerID).ID
         End Using
         Dim notes = "/CaseManagement/Classroom/" & classroomID & "/LogNotes/"
+        ' The classroom page offers its log notes; their Add form starts at the classroom (form crawl).
+        Assert.Contains(notes & "Add", Site.GetPage("/CaseManagement/Provider/" & providerID & "/Classroom/Show/" & classroomID))
+        Assert.Contains("name=""ClassroomID"" type=""text"" value=""" & classroomID & """", Site.GetPage(notes & "Add"))
         Dim note = "Note " & TestData.UniqueText()
         Assert.Contains("You must enter a log date.", Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", ""))
         Site.Post(notes & "Create", "ClassroomID", classroomID.ToString(), "LogEntry", note, "LogDate", "01/03/2027")
