@@ -200,8 +200,15 @@ Public Class ChildProviderScreenTests
             Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
             Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
             Using db As New CAREEntities
-                Assert.Equal(45D, db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID).WeeklyHours.Value)
+                Dim row = db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID)
+                Assert.Equal(45D, row.WeeklyHours.Value)
+                ' A row of a program without a family fee schedule opens from the list (its fee schedule is then 0).
+                Dim program As New Program With {.Name = "Program " & TestData.UniqueText()}
+                row.Program = program
+                db.SaveChanges()
             End Using
+            Dim rowLink = Regex.Match(Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"), "/CaseManagement/Schedule/\d+/Enrollment/0/Show/01/\d+").Value
+            Assert.Contains("<h2>ScheduleEnrollment", Site.GetPage(rowLink))
 
             Dim rmr = Site.GetPage("/CaseManagement/Schedule/ValidateRMRBySchedule?ScheduleId=" & scheduleID & "&ChildID=" & childID & "&ProviderID=" & providerID &
                                    "&ProviderTypeID=" & providerTypeID & "&StartDate=01/01/2027&StopDate=06/30/2027&UseCurrentDate=false")

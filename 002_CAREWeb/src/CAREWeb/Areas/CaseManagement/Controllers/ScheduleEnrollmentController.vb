@@ -587,15 +587,15 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 programFFSchedule = 0
 
                 ' When the ProgramSource option is 1, the fee schedule comes from the child-level
-                ' program rather than from the row's own program. A missing program gives 0.
+                ' program rather than from the row's own program. A missing program or fee schedule gives 0.
                 If pfsOption = 1 Then
                     If ProgramRepository Is Nothing Then
                         ProgramRepository = CAREDataRepository.ProgramRepository()
                     End If
                     programSource = ProgramRepository.FindWithoutRightsCheck(getProgramID)
-                    programFFSchedule = If(programSource IsNot Nothing, programSource.FamilyFeeSchedule, 0)
+                    programFFSchedule = If(programSource?.FamilyFeeSchedule, 0)
                 Else
-                    programFFSchedule = If(ScheduleDetail.Program IsNot Nothing, ScheduleDetail.Program.FamilyFeeSchedule, 0)
+                    programFFSchedule = If(ScheduleDetail.Program?.FamilyFeeSchedule, 0)
                 End If
 
                 ViewData("ProgramFamilyFeeSchedule") = programFFSchedule
