@@ -785,16 +785,24 @@ LANGUAGE sql STABLE AS $$
         OR (coalesce("criCheckOptions", 0) <> 1 AND h."AttendanceDate" > coalesce("criStopDate", 'infinity')))
 $$;
 
+-- What a garnishment has paid its payee so far: its ledger lines above zero, not void (as
+-- sinsAPLedger_ProviderGarnishment writes them, which reads it for what is left of GarnishmentTotal).
+CREATE OR REPLACE FUNCTION "ProviderGarnishmentDeducted"("criProviderGarnishmentID" integer)
+RETURNS numeric
+LANGUAGE sql STABLE AS $$
+    SELECT coalesce(sum(l."Total"), 0) FROM "tblAPLedger" l WHERE l."ProviderGarnishmentID" = "criProviderGarnishmentID" AND l."Total" > 0 AND NOT l."Void"
+$$;
+
 -- ProviderGarnishmentsController: the provider's garnishments, with the rate shown as a percentage (type 1) or an
 -- amount, the type by name and the payee (a provider) by name; TotalDeducted is what the garnishment has paid its payee
--- so far (its ledger lines above zero, not void, as sinsAPLedger_ProviderGarnishment writes them).
+-- so far.
 CREATE OR REPLACE FUNCTION "ProviderGarnishmentItems"("criProviderID" integer DEFAULT NULL)
 RETURNS TABLE ("ProviderGarnishmentID" integer, "ProviderID" integer, "GarnishmentType" smallint, "PayTo" integer,
     "GarnishmentRate" numeric, "GarnishmentTotal" numeric, "TotalDeducted" numeric, "StartDate" timestamp, "StopDate" timestamp,
     "GarnishmentRateDisplay" text, "GarnishmentTypeDisplay" text, "PayToName" text)
 LANGUAGE sql STABLE AS $$
     SELECT g."ProviderGarnishmentID", g."ProviderID", g."GarnishmentType"::smallint, g."PayTo", g."GarnishmentRate", g."GarnishmentTotal",
-           coalesce((SELECT sum(l."Total") FROM "tblAPLedger" l WHERE l."ProviderGarnishmentID" = g."ProviderGarnishmentID" AND l."Total" > 0 AND NOT l."Void"), 0),
+           "ProviderGarnishmentDeducted"(g."ProviderGarnishmentID"),
            g."StartDate", g."StopDate",
            CASE WHEN g."GarnishmentType" = 1 THEN to_char(g."GarnishmentRate", 'FM990.00') || '%' ELSE to_char(g."GarnishmentRate", 'FM$999,999,990.00') END,
            CASE WHEN g."GarnishmentType" = 1 THEN 'Percentage' ELSE 'Amount' END, coalesce(p."ProviderName", '')

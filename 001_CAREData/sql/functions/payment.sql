@@ -1424,7 +1424,7 @@ BEGIN
                AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" x WHERE x."BatchID" = l."BatchID" AND x."VoucherID" = l."VoucherID" AND x."ProviderGarnishmentID" IS NOT NULL)
              GROUP BY l."BatchID", l."VoucherID", g."ProviderGarnishmentID" ORDER BY l."BatchID", l."VoucherID" LOOP
         amt := least(CASE WHEN v."GarnishmentType" = 1 THEN round(v.total * v."GarnishmentRate" / 100, 2) ELSE v."GarnishmentRate" END,
-                     v."GarnishmentTotal" - coalesce((SELECT sum(x."Total") FROM "tblAPLedger" x WHERE x."ProviderGarnishmentID" = v.gid AND x."Total" > 0 AND NOT x."Void"), 0),
+                     v."GarnishmentTotal" - "ProviderGarnishmentDeducted"(v.gid),
                      v.total);
         CONTINUE WHEN amt <= 0;
         INSERT INTO "tblAPLedger" ("LedgerDate", "ControlNumber", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ProviderID",
