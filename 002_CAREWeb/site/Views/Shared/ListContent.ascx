@@ -20,7 +20,8 @@
     Dim keyName = If(itemType Is Nothing OrElse itemType.GetProperty("ID") IsNot Nothing, "ID", itemType.GetProperties().Select(Function(p) p.Name).FirstOrDefault(Function(n) n.EndsWith("ID")))
     ' The row's key goes by the name the controller's Edit takes it (childAbsenceID where its route names it so), else id.
     Dim keyParam = CStr(ViewContext.RouteData.Values("controller")) & "ID"
-    If Not ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = "Edit" AndAlso m.GetParameters().Any(Function(q) String.Equals(q.Name, keyParam, StringComparison.OrdinalIgnoreCase))) Then keyParam = "id"
+    Dim edits = ViewContext.Controller.GetType().GetMethods().Where(Function(m) m.Name = "Edit").ToList()
+    If Not edits.Any(Function(m) m.GetParameters().Any(Function(q) String.Equals(q.Name, keyParam, StringComparison.OrdinalIgnoreCase))) Then keyParam = "id"
     ' familyID: the family of a list whose actions take it (FamilyNOA); Edit where the controller has one.
     Dim Row = Function(id As String) New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}, {"familyID", ViewContext.RouteData.Values("familyID")}}
     Dim Cell As Func(Of Object, String, String) =
@@ -43,7 +44,7 @@
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>
             <a href="<%= Url.Action("Show", Row(id)) %>">Show</a>
-            <% If ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = "Edit") Then %><a href="<%= Url.Action("Edit", Row(id)) %>">Edit</a><% End If %>
+            <% If edits.Count > 0 Then %><a href="<%= Url.Action("Edit", Row(id)) %>">Edit</a><% End If %>
             <form method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
         </td>
     </tr>
