@@ -45,7 +45,7 @@
         <td>
             <a href="<%= Url.Action("Show", Row(id)) %>">Show</a>
             <% If edits.Count > 0 Then %><a href="<%= Url.Action("Edit", Row(id)) %>">Edit</a><% End If %>
-            <form method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+            <form data-call method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
         </td>
     </tr>
     <% Next %>

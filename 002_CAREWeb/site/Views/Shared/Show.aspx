@@ -16,7 +16,7 @@
     <% If id IsNot Nothing AndAlso Not {"", "0"}.Contains(id.ToString()) Then %>
     <p>
         <a href="<%= Url.Action("Edit", row) %>">Edit</a>
-        <form method="post" action="<%= Url.Action("Delete", row) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+        <form data-call method="post" action="<%= Url.Action("Delete", row) %>" style="display:inline"><input type="submit" value="Delete" /></form>
     </p>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>

@@ -48,7 +48,10 @@
 <%      ElseIf pt Is GetType(Boolean) Then %>
             <%= Html.CheckBox(p.Name, CBool(If(value, False))) %>
 <%      Else %>
-            <%= Html.TextBox(p.Name, text, New With {.class = If(pt Is GetType(Date), "date", If(pt.IsPrimitive OrElse pt Is GetType(Decimal), "number", "text"))}) %>
+<%          ' A date or number that cannot be nothing is marked data-required: its rules (care.js) then fail when it is empty.
+            Dim attributes As New Dictionary(Of String, Object) From {{"class", If(pt Is GetType(Date), "date", If(pt.IsPrimitive OrElse pt Is GetType(Decimal), "number", "text"))}}
+            If p.PropertyType.IsValueType AndAlso pt Is p.PropertyType Then attributes("data-required") = "data-required" %>
+            <%= Html.TextBox(p.Name, text, attributes) %>
 <%      End If %>
         </td>
     </tr>

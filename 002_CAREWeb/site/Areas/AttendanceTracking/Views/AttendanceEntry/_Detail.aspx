@@ -11,7 +11,7 @@
                       Next
                       Return sb.ToString()
                   End Function %>
-<form id="attendance" method="post" action="<%= Url.Action(If(daily, "SubmitAttendanceDaily", "SubmitAttendance")) %>">
+<form data-call id="attendance" method="post" action="<%= Url.Action(If(daily, "SubmitAttendanceDaily", "SubmitAttendance")) %>">
 <% If daily Then %>
     <input type="hidden" name="ProviderIDCriteria" value="<%= Request("ProviderID") %>" />
     <input type="hidden" name="ChildIDCriteria" value="<%= Request("ChildID") %>" />

@@ -18,7 +18,7 @@
         <td><%= Html.Encode(NameFor(ViewData("CareTimes"), att.CareTimeID)) %></td>
         <td><%= If(att.Breakfast, "B ", "") & If(att.Lunch, "L ", "") & If(att.Snack, "S ", "") & If(att.Dinner, "D", "") %></td>
         <td colspan="5"></td>
-        <td><% If daily And canDelete Then %><form method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>"><input type="submit" value="Delete" /></form><% End If %></td>
+        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>"><input type="submit" value="Delete" /></form><% End If %></td>
     </tr>
     <% For Each det In a.AttendanceDetailList %>
     <tr class="line"><td colspan="6"></td>
@@ -32,7 +32,7 @@
 </table>
 <% If Not daily And canDelete And Model.Count > 0 Then
        Dim startDate = CDate(Request("StartDate")), stopDate = CDate(Request("StopDate")) %>
-<form method="post" action="<%= Url.Action("Delete") %>">
+<form data-call method="post" action="<%= Url.Action("Delete") %>">
     <input type="hidden" name="childID" value="<%= Request("ChildID") %>" /><input type="hidden" name="providerID" value="<%= Request("ProviderID") %>" />
     <input type="hidden" name="startMonth" value="<%= startDate.Month %>" /><input type="hidden" name="startDay" value="<%= startDate.Day %>" /><input type="hidden" name="startYear" value="<%= startDate.Year %>" />
     <input type="hidden" name="stopMonth" value="<%= stopDate.Month %>" /><input type="hidden" name="stopDay" value="<%= stopDate.Day %>" /><input type="hidden" name="stopYear" value="<%= stopDate.Year %>" />

@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>New Attendance Sheet</h2>
     <%-- CreateAttendanceSheet answers with the new sheet's ID. --%>
-    <form method="post" action="<%= Url.Action("CreateAttendanceSheet") %>">
+    <form data-call method="post" action="<%= Url.Action("CreateAttendanceSheet") %>">
         <input type="hidden" name="UserID" value="<%= ViewData("UserID") %>" />
         <input type="hidden" name="DateCreated" value="<%= Date.Today.ToString("MM/dd/yyyy") %>" />
         <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" /></label>

@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of List(Of CAREData.NOATemplateItem))" %>
 <%-- The NOA templates in effect for the child on the date; the chosen one goes to GenerateNOA of the controller that rendered this (ChildProgram, ChildProgramSchedule or Schedule). --%>
-<form method="get" action="<%= Url.Action("GenerateNOA") %>">
+<form data-call method="get" action="<%= Url.Action("GenerateNOA") %>">
     <%= Html.Hidden("ChildID", ViewData("ChildID")) %>
     <%= Html.Hidden("EffectiveDate", CDate(ViewData("EffectiveDate")).ToString("MM/dd/yyyy")) %>
     <%= Html.Hidden("GenerateNOAOption", ViewData("GenerateNOAOption")) %>

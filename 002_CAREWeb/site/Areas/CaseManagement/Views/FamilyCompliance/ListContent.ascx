@@ -6,7 +6,7 @@
     <tr><td><%= c.DueDate.ToShortDateString() %></td><td><%= If(c.Specialist Is Nothing, "", Html.Encode(c.Specialist.Name)) %></td>
         <td><%= Html.Encode(String.Join(", ", c.FamilyComplianceTasks.Select(Function(t) t.ComplianceTask.Name & If(t.CompletionDate.HasValue, " (done " & t.CompletionDate.Value.ToShortDateString() & ")", "")))) %></td>
         <td><a href="<%= Url.Action("Edit", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = c.ID}) %>">Edit</a>
-            <form method="post" action="<%= Url.Action("Delete", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = c.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("Delete", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = c.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>
 <h3>Reminders</h3>
@@ -16,6 +16,6 @@
     <tr><td><%= If(r.ReviewDate.HasValue, r.ReviewDate.Value.ToShortDateString(), "") %></td><td><%= Html.Encode(r.ReviewMemo) %></td>
         <td><%= If(r.CompletionDate.HasValue, r.CompletionDate.Value.ToShortDateString(), "") %></td>
         <td><a href="<%= Url.Action("EditReminder", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .familyReminderID = r.ID}) %>">Edit</a>
-            <form method="post" action="<%= Url.Action("DeleteReminder", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = r.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("DeleteReminder", "FamilyCompliance", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .ID = r.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>

@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of List(Of CAREData.NOATemplateItem))" %>
 <%-- The NOA templates in effect for the family on the date; the chosen one goes to GenerateNOA. --%>
-<form method="get" action="<%= Url.Action("GenerateNOA") %>">
+<form data-call method="get" action="<%= Url.Action("GenerateNOA") %>">
     <%= Html.Hidden("familyID", ViewData("FamilyID")) %>
     <%= Html.Hidden("EffectiveDate", CDate(ViewData("EffectiveDate")).ToString("MM/dd/yyyy")) %>
     <%= Html.Hidden("NOACategoryCode", ViewData("NOACategoryCode")) %>

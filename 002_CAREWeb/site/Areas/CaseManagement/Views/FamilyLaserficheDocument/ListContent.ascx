@@ -8,6 +8,6 @@
         <td><%= If(d.DocumentCategory Is Nothing, "", Html.Encode(d.DocumentCategory.Name)) %></td>
         <td><%= Html.ActionLink(If(d.Filepath, "file"), "ShowDocument", "FamilyLaserficheDocument", New With {.familyDocumentID = d.ID}, Nothing) %></td>
         <td><%= Html.ActionLink("Edit", "Edit", "FamilyLaserficheDocument", New With {.familyID = familyID, .familyDocumentID = d.ID}, Nothing) %>
-            <form method="post" action="<%= Url.Action("Delete", "FamilyLaserficheDocument", New With {.familyID = familyID, .familyDocumentID = d.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("Delete", "FamilyLaserficheDocument", New With {.familyID = familyID, .familyDocumentID = d.ID}) %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>

@@ -6,6 +6,6 @@
         <% Html.RenderPartial("_Fields", Model) %>
         <input type="submit" value="Save" />
     </form>
-    <form method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
     <p><%= Html.ActionLink("Back to the notices", "NOA", "Family", New With {.id = ViewData("FamilyID")}, Nothing) %></p>
 </asp:Content>

@@ -1,7 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyServiceNeed)" %>
 <%-- A service need copied into a new one (FamilyServiceNeed/CopySchedule): the old need stops on OldStopDate, the new
      one takes the need status FamilyNeedStatusID, these fields and a week schedule of one day line (the copy's names). --%>
-<form method="post" action="<%= Url.Action("CopySchedule", "FamilyServiceNeed") %>">
+<form data-call method="post" action="<%= Url.Action("CopySchedule", "FamilyServiceNeed") %>">
     <%= Html.Hidden("FamilyID", Model.FamilyID) %><%= Html.Hidden("FamilyNeedID", Model.ID) %>
     <% If Model.Employment Then %><%= Html.Hidden("Employment", "1") %><% End If %><% If Model.School Then %><%= Html.Hidden("School", "1") %><% End If %>
     <p><label for="OldStopDate">Old need stops</label> <%= Html.TextBox("OldStopDate") %></p>

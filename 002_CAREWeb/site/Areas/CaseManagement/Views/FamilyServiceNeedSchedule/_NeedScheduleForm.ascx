@@ -6,7 +6,7 @@
    Dim needID = If(adding, ViewData("parentId"), Model.FamilyServiceNeedID)
    Dim need = If(adding, Nothing, Model.FamilyServiceNeed) %>
 <% Html.RenderPartial("_ValidationErrors") %>
-<form method="post" action="<%= Url.Action(If(adding, "CreateSchedule", "UpdateSchedule")) %>">
+<form data-call method="post" action="<%= Url.Action(If(adding, "CreateSchedule", "UpdateSchedule")) %>">
     <input type="hidden" name="NeedID" value="<%= needID %>" /><input type="hidden" name="NeedScheduleID" value="<%= Model.ID %>" />
     <input type="hidden" name="FamilyID" value="<%= If(need Is Nothing, If(ViewData("FamilyID"), Request.QueryString("FamilyID")), need.FamilyID) %>" />
     <p><label for="EffectiveDate">Effective date</label> <input type="text" id="EffectiveDate" name="EffectiveDate" value="<%= If(adding, "", Model.EffectiveDate.ToShortDateString()) %>" />
@@ -20,6 +20,6 @@
 <form method="post" action="<%= Url.Action("UpdateDetail") %>"><input type="hidden" name="id" value="<%= line.ID %>" />
     <% Html.RenderPartial("_NeedScheduleLine", line, New ViewDataDictionary) %>
     weekly <input type="text" name="WeeklyHours" value="<%= line.WeeklyHours %>" /> <input type="submit" value="Save line" /></form>
-<form method="post" action="<%= Url.Action("DeleteDetail", New With {.id = line.ID}) %>"><input type="submit" value="Delete line" /></form>
+<form data-call method="post" action="<%= Url.Action("DeleteDetail", New With {.id = line.ID}) %>"><input type="submit" value="Delete line" /></form>
 <%     Next
    End If %>

@@ -5,5 +5,5 @@
     <% Html.RenderPartial("_ProviderFields", Model) %>
     <input type="submit" value="Save" />
 </form>
-<form method="post" action="<%= Url.Action("Delete", "Provider", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+<form data-call method="post" action="<%= Url.Action("Delete", "Provider", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
 </asp:Content>

@@ -7,6 +7,6 @@
         <td><%= If(d.DocumentCategory Is Nothing, "", Html.Encode(d.DocumentCategory.Name)) %></td>
         <td><%= Html.ActionLink(If(d.Filepath, "file"), "ShowDocument", "ProviderLaserficheDocument", New With {.providerDocumentID = d.ID, .parentId = ViewData("parentId")}, Nothing) %></td>
         <td><%= Html.ActionLink("Edit", "Edit", "ProviderLaserficheDocument", New With {.id = d.ID, .parentId = ViewData("parentId")}, Nothing) %>
-            <form method="post" action="<%= Url.Action("Delete", "ProviderLaserficheDocument", New With {.id = d.ID, .parentId = ViewData("parentId")}) %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("Delete", "ProviderLaserficheDocument", New With {.id = d.ID, .parentId = ViewData("parentId")}) %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>

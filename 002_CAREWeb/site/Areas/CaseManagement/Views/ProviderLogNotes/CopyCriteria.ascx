@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.ProviderLog)" %>
 <%-- Copies the provider log note to a family's case notes (CopyToFamilyNotes, a POST). --%>
-<form method="post" action="<%= Url.Action("CopyToFamilyNotes", "ProviderLogNotes") %>">
+<form data-call method="post" action="<%= Url.Action("CopyToFamilyNotes", "ProviderLogNotes") %>">
 <%= Html.Hidden("ID", Model.ID) %>
 <label for="FamilyID">FamilyID</label> <%= Html.TextBox("FamilyID") %>
 <label for="LogDate">LogDate</label> <%= Html.TextBox("LogDate", Model.LogDate) %>

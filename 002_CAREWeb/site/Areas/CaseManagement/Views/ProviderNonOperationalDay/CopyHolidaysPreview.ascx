@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%-- Copies the agency's holidays between two dates as the provider's non-operational days (CopyHolidays). --%>
-<form method="get" action="<%= Url.Action("CopyHolidays", "ProviderNonOperationalDay") %>">
+<form data-call method="get" action="<%= Url.Action("CopyHolidays", "ProviderNonOperationalDay") %>">
 <%= Html.Hidden("parentId", ViewContext.RouteData.Values("parentId")) %>
 <% For Each f In {"classroomId", "Startdate", "StopDate"} %>
 <label for="<%= f %>"><%= f %></label> <%= Html.TextBox(f) %>

@@ -8,5 +8,5 @@
     <% Html.RenderPartial("_ScheduleFields", Model) %>
     <input type="submit" value="Save" />
 </form>
-<form method="post" action="<%= Url.Action("Delete", "Schedule", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+<form data-call method="post" action="<%= Url.Action("Delete", "Schedule", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
 </asp:Content>

@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.ScheduleDetailTemp)" %>
 <%-- A variable schedule for the schedule: the alerts to add to its provider payment notes (GenerateVarSchedule). --%>
-<form method="post" action="<%= Url.Action("GenerateVarSchedule", "ScheduleEnrollment") %>">
+<form data-call method="post" action="<%= Url.Action("GenerateVarSchedule", "ScheduleEnrollment") %>">
 <%= Html.Hidden("ScheduleID", ViewData("ScheduleID")) %>
 <label for="CreateScheduleAlerts">CreateScheduleAlerts</label> <%= Html.TextBox("CreateScheduleAlerts", "1") %>
 <label for="ScheduleAlerts">ScheduleAlerts</label> <%= Html.TextArea("ScheduleAlerts", "") %>

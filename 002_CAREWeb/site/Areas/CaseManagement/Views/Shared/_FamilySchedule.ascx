@@ -38,7 +38,7 @@
     <% For Each s In Model %>
     <tr><td><%= d(s.EffectiveDate) %></td><td><%= s.WeeklyHours %></td><td><%= Html.Encode(s.Memo) %></td>
         <td><a href="<%= Url.Action("Show", ctl) & q & ViewData(parentKey) & "&" & schedKey & "=" & s.ID %>">Edit</a>
-            <form method="post" action="<%= Url.Action("Delete", ctl) & "?" & schedKey & "=" & s.ID %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("Delete", ctl) & "?" & schedKey & "=" & s.ID %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>
 <% End If %>

@@ -24,7 +24,7 @@
     <tr><td><%= l.Variable %></td><td><%= t(l.StartTime) %></td><td><%= t(l.StopTime) %></td><td><%= l.Hours %></td><td><%= l.WeeklyHours %></td>
         <td><%= String.Join(" ", lineDays.Select(Function(x) days(CInt(x.DayID) - 1))) %></td>
         <td><a href="<%= Url.Action("Show", ctl) & q %>">Edit</a>
-            <form method="post" action="<%= Url.Action("Delete", ctl) & q %>"><input type="submit" value="Delete" /></form></td></tr>
+            <form data-call method="post" action="<%= Url.Action("Delete", ctl) & q %>"><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>
 <% Else

@@ -14,7 +14,7 @@
             <td><%= Html.Encode(s.TransactionType) %></td><td><%= Html.Encode(s.ReferenceNo) %></td><td><%= s.Credits.ToString("0.00") %></td>
             <td><%= s.Debits.ToString("0.00") %></td><td><%= CDec(If(s.Balance, 0D)).ToString("0.00") %></td><td><%= s.Void %></td>
             <td><%= Html.ActionLink("Detail", "Detail", key)%>
-                <form method="post" action="<%= Url.Action("VoidTransaction") %>"><% For Each p In New RouteValueDictionary(key) %><input type="hidden" name="<%= p.Key %>" value="<%= If(p.Key = "void", (s.Void <> "Yes").ToString(), p.Value) %>" /><% Next %><input type="submit" value="<%= If(s.Void = "Yes", "Restore", "Void") %>" /></form></td></tr>
+                <form data-call method="post" action="<%= Url.Action("VoidTransaction") %>"><% For Each p In New RouteValueDictionary(key) %><input type="hidden" name="<%= p.Key %>" value="<%= If(p.Key = "void", (s.Void <> "Yes").ToString(), p.Value) %>" /><% Next %><input type="submit" value="<%= If(s.Void = "Yes", "Restore", "Void") %>" /></form></td></tr>
     <% Next %>
     </table>
     <% End If %>

@@ -3,7 +3,7 @@
     <h2>Family Fee Statement</h2>
     <% Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy") %>
     <%-- The statement's texts are saved for the format (SaveReport_SELVITOR_QUAVIMEX); the statement prints from the report. --%>
-    <form id="texts" method="get" action="<%= Url.Action("SaveReport_SELVITOR_QUAVIMEX") %>">
+    <form data-call id="texts" method="get" action="<%= Url.Action("SaveReport_SELVITOR_QUAVIMEX") %>">
         <input type="hidden" name="format" value="<%= ViewData("Format") %>" />
         <label>Remarks <input name="remarksSection" value="<%= Html.AttributeEncode(ViewData("SELVITORRemarksSection")) %>" /></label>
         <label>Tear-off comments <input name="tearOffComment" value="<%= Html.AttributeEncode(ViewData("SELVITORTearOffComments")) %>" /></label>

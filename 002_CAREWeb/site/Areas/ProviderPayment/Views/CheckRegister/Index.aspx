@@ -18,5 +18,5 @@
     <p><%= Html.ActionLink("Print checks", "PrintCheck") %> | <%= Html.ActionLink("Delete checks", "DeleteDateCriteria") %> |
        <%= Html.ActionLink("Funding source transfer", "FundingSourceTransfer") %> | <%= Html.ActionLink("Print register", "ShowCriteriaForm") %> |
        <%= Html.ActionLink("Export", "ShowExportForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %></p>
-    <form method="post" action="<%= Url.Action("PostGarnishment") %>"><input type="submit" value="Post garnishments" /></form>
+    <form data-call method="post" action="<%= Url.Action("PostGarnishment") %>"><input type="submit" value="Post garnishments" /></form>
 </asp:Content>

@@ -10,9 +10,9 @@
         <label>Start date <input type="text" name="StartDate" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
         <label>Stop date <input type="text" name="StopDate" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
     <% End Sub %>
-    <form method="post" action="<%= Url.Action("CalculatePayment") %>"><% fields() %><input type="submit" value="Calculate" /></form>
+    <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>"><% fields() %><input type="submit" value="Calculate" /></form>
     <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields() %><input type="submit" value="Show payments" /></form>
-    <form method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
+    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
     <form method="post" action="<%= Url.Action("SubmitPayments") %>">
         <% fields() %>
         <label>Control number <input type="text" name="ControlNumber" /></label>

@@ -12,13 +12,13 @@
         <label>Stop date <input type="text" name="StopDate" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
     <% End Sub %>
     <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields() %><input type="submit" value="Show payments" /></form>
-    <form method="post" action="<%= Url.Action("CalculatePayment") %>">
+    <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields() %>
         <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
     <form method="get" action="<%= Url.Action("NewDetail") %>"><% fields() %><input type="submit" value="New payment line" /></form>
-    <form method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
+    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
     <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>">
         <% fields() %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
@@ -35,8 +35,8 @@
         <label>Program <input type="text" name="ProgramID" /></label> <label>Specialist <input type="text" name="SpecialistID" /></label>
         <input type="hidden" name="IncludeAttendance" value="0" />
     <% End Sub %>
-    <form method="post" action="<%= Url.Action("ValidateMultiple") %>"><% list() %><input type="submit" value="Check schedules" /></form>
-    <form method="post" action="<%= Url.Action("CalculatePayment_Multiple") %>"><% list() %>
+    <form data-call method="post" action="<%= Url.Action("ValidateMultiple") %>"><% list() %><input type="submit" value="Check schedules" /></form>
+    <form data-call method="post" action="<%= Url.Action("CalculatePayment_Multiple") %>"><% list() %>
         <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2">Attendance</option></select></label>
         <input type="submit" value="Calculate" /></form>
     <form method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>

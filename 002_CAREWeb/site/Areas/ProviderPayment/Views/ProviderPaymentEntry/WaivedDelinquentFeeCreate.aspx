@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Waived delinquent fee</h2>
     <p><%= Html.Encode(ViewData("ChildName")) %> at <%= Html.Encode(ViewData("ProviderName")) %></p>
-    <form method="post" action="<%= Url.Action("CreateWaivedDelinquentFee") %>">
+    <form data-call method="post" action="<%= Url.Action("CreateWaivedDelinquentFee") %>">
         <% For Each key In {"ChildID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID"} %>
         <input type="hidden" name="<%= key %>" value="<%= Html.AttributeEncode(ViewData(key)) %>" />
         <% Next %>

@@ -2,7 +2,7 @@
 <% If ViewData("Errors") IsNot Nothing Then %><p class="notice"><%= Html.Encode(ViewData("Errors")) %></p><% End If %>
 <% Dim editing = ViewData("Mode") = "Edit" %>
 <% Dim options = Function(items As IEnumerable, selected As Object) String.Concat(From i In items Select "<option value=""" & Html.AttributeEncode(i.ID) & """" & If(Object.Equals(i.ID, selected), " selected=""selected""", "") & ">" & Html.Encode(i.Name) & "</option>") %>
-<form method="post" action="<%= If(editing, Url.Action("UpdateDetail", New With {.id = Model.ID}), Url.Action("CreateDetail")) %>">
+<form data-call method="post" action="<%= If(editing, Url.Action("UpdateDetail", New With {.id = Model.ID}), Url.Action("CreateDetail")) %>">
     <input type="hidden" name="ChildID" value="<%= Model.ChildID %>" /><input type="hidden" name="ProviderID" value="<%= Model.ProviderID %>" />
     <label>Start date <input type="text" name="StartDate" value="<%= Model.StartDate.ToShortDateString() %>" /></label>
     <label>Stop date <input type="text" name="StopDate" value="<%= Model.StopDate.ToShortDateString() %>" /></label>

@@ -8,7 +8,7 @@
         <td><%= item.BatchID %></td><td><%= item.VoucherID %></td><td><%= Html.Encode(item.Field1) %></td><td><%= Html.Encode(item.Field2) %></td><td><%= Html.Encode(item.Field3) %></td>
         <td><%= Html.Encode(item.Field4) %></td><td><%= Html.Encode(item.Field5) %></td><td><%= Html.Encode(item.Field6) %></td><td><%= Html.Encode(item.Field7) %></td>
         <td><%= Html.Encode(item.MonthYear) %></td><td><%= Html.Encode(item.Void) %></td><td><%= Html.Encode(item.Exported) %></td><td><%= String.Format("{0:N2}", item.Total) %></td>
-        <td><form method="post" action="<%= Url.Action("Void") %>">
+        <td><form data-call method="post" action="<%= Url.Action("Void") %>">
             <input type="hidden" name="batchID" value="<%= item.BatchID %>" /><input type="hidden" name="voucherID" value="<%= item.VoucherID %>" />
             <input type="hidden" name="setVoid" value="<%= (item.Void <> "Yes").ToString() %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" />
             <input type="submit" value="<%= If(item.Void = "Yes", "Restore", "Void") %>" /></form></td>

@@ -9,13 +9,13 @@
         <td><%= Html.Encode(item.Field4) %></td><td><%= Html.Encode(item.Field5) %></td><td><%= Html.Encode(item.Field6) %></td><td><%= Html.Encode(item.Field7) %></td>
         <td><%= Html.Encode(item.mmyy) %></td><td><%= String.Format("{0:N2}", item.Total) %></td><td><%= Html.Encode(item.OnHoldDisplay) %></td>
         <td>
-            <form method="post" action="<%= Url.Action("Hold") %>">
+            <form data-call method="post" action="<%= Url.Action("Hold") %>">
                 <input type="hidden" name="providerID" value="<%= item.ProviderID %>" /><input type="hidden" name="childID" value="<%= item.ChildID %>" />
                 <input type="hidden" name="programID" value="<%= item.ProgramID %>" /><input type="hidden" name="startDate" value="<%= item.StartDate %>" />
                 <input type="hidden" name="stopDate" value="<%= item.StopDate %>" /><input type="hidden" name="userID" value="<%= item.UserID %>" />
                 <input type="submit" value="Hold / release" />
             </form>
-            <form method="post" action="<%= Url.Action("DeleteBulk") %>"><input type="hidden" name="Items" value="<%= item.strQueueID %>" /><input type="submit" value="Delete" /></form>
+            <form data-call method="post" action="<%= Url.Action("DeleteBulk") %>"><input type="hidden" name="Items" value="<%= item.strQueueID %>" /><input type="submit" value="Delete" /></form>
         </td>
     </tr>
     <% Next %>

@@ -4,8 +4,8 @@
     <% If ViewData("QueueLocked") = 1 Then %>
     <p>The queue is locked by <%= Html.Encode(ViewData("WhoLocked")) %>.</p>
     <% End If %>
-    <form method="post" action="<%= Url.Action("AddPPQLock") %>"><input type="submit" value="Lock queue" /></form>
-    <form method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form>
+    <form data-call method="post" action="<%= Url.Action("AddPPQLock") %>"><input type="submit" value="Lock queue" /></form>
+    <form data-call method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form>
     <% Dim criteria = Sub(withVoucherDate As Boolean) %>
         <p>
             <label>Division <input type="text" name="divisionID" value="0" /></label>
@@ -40,11 +40,11 @@
         <input type="submit" value="Show" />
     </form>
     <h3>Check for duplicates and post to vouchers</h3>
-    <form method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
+    <form data-call method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
         <% criteria(True) %>
         <input type="submit" value="Check duplicates" />
     </form>
-    <form method="post" action="<%= Url.Action("Post") %>">
+    <form data-call method="post" action="<%= Url.Action("Post") %>">
         <% criteria(True) %>
         <input type="submit" value="Post" />
     </form>

@@ -1,7 +1,7 @@
 <%@ Page Title="Security" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Security</h2>
-    <form method="post" action="<%= Url.Action("UpdateLicense") %>">
+    <form data-call method="post" action="<%= Url.Action("UpdateLicense") %>">
         <label for="LicenseNo">License number</label> <%= Html.TextBox("LicenseNo", ViewData("LicenseNo")) %> <input type="submit" value="Update License" />
         <p>Expires: <%= Html.Encode(ViewData("ExpirationDate")) %> | Maximum active users: <%= Html.Encode(ViewData("MaxActiveUsers")) %> |
            Current active users: <%= Html.Encode(ViewData("CurrentActiveUsers")) %></p>
@@ -15,9 +15,9 @@
     </form>
     <p><%= Html.ActionLink("New user", "NewUser", New With {.rolename = ViewData("Role")}) %> | <%= Html.ActionLink("New group", "NewGroup") %> |
        <%= Html.ActionLink("Copy group rights", "CopyGroupRights") %></p>
-    <form method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Grant all" /></form>
-    <form method="post" action="<%= Url.Action("RevokeAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Revoke all" /></form>
-    <form method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="rolename" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Delete group" /></form>
+    <form data-call method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Grant all" /></form>
+    <form data-call method="post" action="<%= Url.Action("RevokeAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Revoke all" /></form>
+    <form data-call method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="rolename" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Delete group" /></form>
     <h3>Users</h3>
     <ul>
     <% For Each u In ViewData("users") %>

@@ -2,7 +2,7 @@
 <% Dim allowed = CType(ViewData("AllowedUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList()
    Dim available = CType(ViewData("AvailableUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList() %>
 <h4>Divisions</h4>
-<form method="post" action="<%= Url.Action("UserDivisions", "Group", New With {.area = "Security"}) %>">
+<form data-call method="post" action="<%= Url.Action("UserDivisions", "Group", New With {.area = "Security"}) %>">
     <input type="hidden" name="userID" value="<%= If(Model IsNot Nothing, Model.ID, Request("userID")) %>" />
     <select name="AllowedUserDivisions" multiple="multiple">
     <% For Each d In allowed %><option value="<%= d.ID %>" selected="selected"><%= Html.Encode(d.Name) %></option><% Next %>

@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.User)" %>
 <h3>User settings: <%= Html.Encode(Model.Logon) %></h3>
-<form method="post" action="<%= Url.Action("UserSettings", "Group", New With {.area = "Security"}) %>">
+<form data-call method="post" action="<%= Url.Action("UserSettings", "Group", New With {.area = "Security"}) %>">
     <input type="hidden" name="id" value="<%= Model.ID %>" />
     <p><label for="Logon">Logon</label> <%= Html.TextBox("Logon", Model.Logon) %></p>
     <p><label for="ASPPassword">Password</label> <%= Html.Password("ASPPassword", ViewData("ASPPassword")) %></p>

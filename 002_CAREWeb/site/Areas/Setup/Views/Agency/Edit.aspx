@@ -10,7 +10,7 @@
         <input type="submit" value="Save" />
     </form>
     <% For Each slot In {"Filepath", "Signature1", "Signature2"} %>
-    <form method="post" action="<%= Url.Action("DeleteLogo", New With {.FileName = slot, .AgencyID = id}) %>" style="display:inline"><input type="submit" value="Remove <%= If(slot = "Filepath", "logo", slot) %>" /></form>
+    <form data-call method="post" action="<%= Url.Action("DeleteLogo", New With {.FileName = slot, .AgencyID = id}) %>" style="display:inline"><input type="submit" value="Remove <%= If(slot = "Filepath", "logo", slot) %>" /></form>
     <% Next %>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>

@@ -1,7 +1,7 @@
 <%@ Page Title="Compliance task batch" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Compliance task batch</h2>
-    <form method="post" action="<%= Url.Action("CreateBatch") %>">
+    <form data-call method="post" action="<%= Url.Action("CreateBatch") %>">
         <p><label for="DivisionID">Division ID</label> <%= Html.TextBox("DivisionID") %>
            <label for="ComplianceTaskID">Compliance task ID</label> <%= Html.TextBox("ComplianceTaskID") %>
            <label for="ComplianceTypeID">Compliance type ID</label> <%= Html.TextBox("ComplianceTypeID") %></p>

@@ -5,7 +5,7 @@
     <tr><td><%= Html.ActionLink(p.Property.Name, "Show", "CustomProperties", New With {.ObjectControlID = p.ObjectControlID, .ObjectControlPropertyID = p.ID}, Nothing) %></td>
         <td><%= Html.Encode(p.Value) %></td>
         <td><%= Html.ActionLink("Edit", "Edit", "CustomProperties", New With {.ObjectControlID = p.ObjectControlID, .ObjectControlPropertyID = p.ID}, Nothing) %>
-            <form method="post" action="<%= Url.Action("Delete", "CustomProperties") %>"><input type="hidden" name="ObjectControlID" value="<%= p.ObjectControlID %>" />
+            <form data-call method="post" action="<%= Url.Action("Delete", "CustomProperties") %>"><input type="hidden" name="ObjectControlID" value="<%= p.ObjectControlID %>" />
             <input type="hidden" name="ObjectControlPropertyID" value="<%= p.ID %>" /><input type="submit" value="Delete" /></form></td></tr>
     <% Next %>
 </table>

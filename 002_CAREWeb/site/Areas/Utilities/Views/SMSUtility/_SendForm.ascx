@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of List(Of CAREData.SMSUtility_lstFamilyProvider_Result))" %>
-<form method="post" action="<%= Url.Action("SendSMS", "SMSUtility") %>" id="SendForm">
+<form data-call method="post" action="<%= Url.Action("SendSMS", "SMSUtility") %>" id="SendForm">
     <input type="hidden" name="ObjectTypeID" id="SendObjectTypeID" value="<%= If(ViewData("ObjectTypeID"), 0) %>" />
     <p><label for="Contacts">Send to</label>
        <select id="Contacts" multiple="multiple" size="8">

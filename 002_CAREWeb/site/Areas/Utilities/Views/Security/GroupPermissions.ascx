@@ -4,16 +4,16 @@
     <h3>Group <%= Html.Encode(ViewData("Group")) %></h3>
     <% If grp IsNot Nothing Then %>
     <p><%= Html.ActionLink("Edit group", "Edit", "Group", New With {.Id = grp.ID}, Nothing) %></p>
-    <form method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="id" value="<%= grp.ID %>" /><input type="submit" value="Delete group" /></form>
+    <form data-call method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="id" value="<%= grp.ID %>" /><input type="submit" value="Delete group" /></form>
     <% End If %>
-    <form method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="groupName" value="<%= Html.AttributeEncode(ViewData("Group")) %>" /><input type="submit" value="Grant all" /></form>
-    <form method="post" action="<%= Url.Action("RevokeAll") %>"><input type="hidden" name="groupName" value="<%= Html.AttributeEncode(ViewData("Group")) %>" /><input type="submit" value="Revoke all" /></form>
+    <form data-call method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="groupName" value="<%= Html.AttributeEncode(ViewData("Group")) %>" /><input type="submit" value="Grant all" /></form>
+    <form data-call method="post" action="<%= Url.Action("RevokeAll") %>"><input type="hidden" name="groupName" value="<%= Html.AttributeEncode(ViewData("Group")) %>" /><input type="submit" value="Revoke all" /></form>
     <h4>Users</h4>
     <table>
         <tr><th>Logon</th><th>Name</th><th></th></tr>
         <% For Each u As CAREData.UserRepository.UserByRole In If(ViewData("Users"), New List(Of CAREData.UserRepository.UserByRole)) %>
         <tr><td><%= Html.ActionLink(u.Logon, "UserSettings", New With {.id = u.ID}) %></td><td><%= Html.Encode(u.LastName & ", " & u.FirstName) %></td>
-            <td><form method="post" action="<%= Url.Action("DeleteUser") %>"><input type="hidden" name="id" value="<%= u.ID %>" /><input type="submit" value="Delete user" /></form></td></tr>
+            <td><form data-call method="post" action="<%= Url.Action("DeleteUser") %>"><input type="hidden" name="id" value="<%= u.ID %>" /><input type="submit" value="Delete user" /></form></td></tr>
         <% Next %>
     </table>
     <h4>Rights</h4>

@@ -3,7 +3,7 @@
     <h2>Divisions of <%= Html.Encode(ViewData("FirstName") & " " & ViewData("LastName")) %></h2>
     <% Dim allowed = CType(ViewData("AllowedUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList()
        Dim available = CType(ViewData("AvailableUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList() %>
-    <form method="post" action="<%= Url.Action("UpdateDivisions", New With {.id = ViewData("userID")}) %>">
+    <form data-call method="post" action="<%= Url.Action("UpdateDivisions", New With {.id = ViewData("userID")}) %>">
         <% For Each f In {"divisionID", "GroupID", "Logon", "Password", "FirstName", "LastName"} %>
         <input type="hidden" name="<%= If(f = "divisionID", "DivisionID", f) %>" value="<%= Html.AttributeEncode(ViewData(f)) %>" />
         <% Next %>

@@ -17,7 +17,7 @@
         <tr><th>Item</th><th></th></tr>
         <% For Each l As CAREData.UserSecurity_LockedProcessesItem In If(ViewData("LockedProcesses"), New List(Of CAREData.UserSecurity_LockedProcessesItem)) %>
         <tr><td><%= Html.Encode(l.Item) %></td>
-            <td><form method="post" action="<%= Url.Action("DeleteLock") %>"><input type="hidden" name="Items" value="<%= Html.AttributeEncode(l.Item) %>" />
+            <td><form data-call method="post" action="<%= Url.Action("DeleteLock") %>"><input type="hidden" name="Items" value="<%= Html.AttributeEncode(l.Item) %>" />
                 <input type="hidden" name="SelectedUserID" value="<%= Model.ID %>" /><input type="submit" value="Unlock" /></form></td></tr>
         <% Next %>
     </table>

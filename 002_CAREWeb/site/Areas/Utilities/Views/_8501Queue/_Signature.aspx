@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Signature</h2>
     <p>Signed by <%= Html.Encode(ViewData("UserName")) %></p>
-    <form method="post" action="<%= Url.Action("SaveSignature") %>">
+    <form data-call method="post" action="<%= Url.Action("SaveSignature") %>">
         <input type="hidden" name="ReportID" value="<%= ViewData("UserID") %>" />
         <p><label for="Signature">Signature</label> <%= Html.TextArea("Signature", "", 4, 60, Nothing) %></p>
         <input type="submit" value="Save signature" />

@@ -1,0 +1,182 @@
+// CARE's page script, loaded on every page by Views/Shared/_ClientRules.ascx (Site.Master).
+// 1. The controller's client-side rules (ViewData "ClientSideValidations", given here as careRules) are checked
+//    before a form posts: a failed rule's message shows above the form, and the form does not post.
+// 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing): it is called
+//    from here, its outcome (the action's message or text, else that it is done) shows above the form, and the
+//    page's content is read again, so what it lists is up to date.
+var care = (function () {
+    var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
+
+    // A time as typed: 3:30, 15:30:00, 3:30 PM.
+    function isTime(text) {
+        var m = /^(\d{1,2}):(\d{2})(?::(\d{2}))?\s*([ap]\.?m\.?)?$/i.exec(text);
+        return !!m && +m[1] < (m[4] ? 13 : 24) && +m[2] < 60 && (!m[3] || +m[3] < 60);
+    }
+
+    // A date as the site's culture reads it (month/day/year, or year-month-day), with a time after it if any,
+    // or a written date (March 4, 2020); null when it is none.
+    function toDate(text) {
+        var m = /^(\d{1,2})[\/.\-](\d{1,2})[\/.\-](\d{4}|\d{2})(?:\s+(.+))?$/.exec(text), y, mo, d;
+        if (m) { mo = +m[1]; d = +m[2]; y = m[3].length === 2 ? (+m[3] < 30 ? 2000 : 1900) + +m[3] : +m[3]; }
+        else if ((m = /^(\d{4})-(\d{1,2})-(\d{1,2})(?:[T\s](.+))?$/.exec(text))) { y = +m[1]; mo = +m[2]; d = +m[3]; }
+        else if (/[a-z]{3}/i.test(text) && !isNaN(Date.parse(text))) { return new Date(Date.parse(text)); }
+        else { return null; }
+        if (y < 1 || mo < 1 || mo > 12 || d < 1 || d > months[mo - 1] || (mo === 2 && d === 29 && (y % 4 || (y % 100 === 0 && y % 400)))) return null;
+        if (m[4] && !isTime(m[4])) return null;
+        return new Date(y, mo - 1, d);
+    }
+
+    function isNumber(text) { return /^-?(\d+\.?\d*|\.\d+)$/.test(text); }
+
+    // Whether a value fails a rule: value and other are the field's and the comparison field's text, trimmed.
+    // An empty field passes the format rules (the model binder reads it as nothing), unless the form marks it
+    // required (a date or number that cannot be nothing).
+    function fails(rule, value, other, required) {
+        var empty = value === "", a, b;
+        switch (rule.Kind) {
+            case "ValidateNotEmpty": case "ValidateNotEmptyListItem": case "SetRequiredProperty": return empty;
+            case "ValidateGreaterThanZero": return !isNumber(value) || +value <= 0;
+            case "SetMaxLengthProperty": a = /(\d+)/.exec(rule.Message); return !!a && value.length > +a[1];
+        }
+        if (empty) return !!required && /^Validate(Date|DateAndTime|Time|Numeric|Integer|NumericDecimal|Currency)$/.test(rule.Kind);
+        switch (rule.Kind) {
+            case "ValidateDate": case "ValidateDateAndTime": return !toDate(value);
+            case "ValidateTime": return !isTime(value) && !toDate(value);
+            case "ValidateFutureDate": a = toDate(value); return !a || a > new Date();
+            case "ValidateNumeric": return !/^-?\d+(\.\d*)?$/.test(value);
+            case "ValidateInteger": return !/^-?\d+$/.test(value);
+            case "ValidateNumericDecimal": return !/^\d*\.?\d*$/.test(value);
+            case "ValidateCurrency": return !/^-?(?:0|[1-9]\d{0,2}(?:,?\d{3})*)(?:\.\d+)?$/.test(value);
+            case "ValidatePhone": a = value.replace(/\D/g, "").length; return a !== 7 && a !== 10;
+            case "ValidateZipCode": return value.length === 9 ? !/^\d{9}$/.test(value) : !/^\d{5}(?:[\-\s]\d{4})?$/.test(value);
+            case "ValidateSSN": return !/^\d{3}-\d{2}-\d{4}$/.test(value) && isNumber(value) && value.length !== 9;
+            case "ValidateEmail": return !/^[^@\s]+@[^@\s]+\.[^@\s]+$/.test(value);
+        }
+        if (other === "") return false;
+        switch (rule.Kind) {
+            case "ValidateDateRange": a = toDate(value); b = toDate(other); return !!a && !!b && a > b;
+            case "ValidateDateRangeSameMonth": a = toDate(value); b = toDate(other);
+                return !!a && !!b && (a.getMonth() !== b.getMonth() || a.getFullYear() !== b.getFullYear());
+            case "ValidateNumericRange": return isNumber(value) && isNumber(other) && +value > +other;
+            case "ValidateTextRange": return value > other;
+        }
+        return false;
+    }
+
+    // The messages of the rules that the values fail, once each: values(field) gives the field's texts, or null
+    // when the form has no such field (its rules are then not this form's); required(field) whether it is marked so.
+    function check(rules, values, required) {
+        var messages = [];
+        (rules || []).forEach(function (rule) {
+            var a = values(rule.Field), b = rule.ComparisonField ? values(rule.ComparisonField) : [""];
+            if (a === null || b === null) return;
+            var failed = a.some(function (v) { return fails(rule, v, b[0], required(rule.Field)); });
+            if (failed && messages.indexOf(rule.Message) < 0) messages.push(rule.Message);
+        });
+        return messages;
+    }
+
+    // What an action answered, as the user reads it: its message or text, else that it is done.
+    function outcome(status, type, text) {
+        var o, m;
+        if (status >= 400) {
+            m = /<title>([^<]*)<\/title>/i.exec(text);
+            return "The action failed: " + (m ? m[1] : status);
+        }
+        if (/json/.test(type) || /^\s*[\{\["]/.test(text)) {
+            try { o = JSON.parse(text); } catch (e) { return text; }
+            if (o === null || typeof o !== "object") return o === true ? "Done." : o === false ? "Not done." : String(o);
+            m = o.message || o.Message || o.msg || o.strMsg || o.parseErrorMsg || o.error || (typeof o.result === "string" ? o.result : "");
+            if (o.success === false || o.result === false || o.isValid === false) return m || "Not done.";
+            if (m || o.success === true || o.result === true) return m || "Done.";
+            // An answer of values only: its simple values, named.
+            return Object.keys(o).filter(function (k) { return o[k] === null || typeof o[k] !== "object"; })
+                .map(function (k) { return k + ": " + o[k]; }).join(", ") || "Done.";
+        }
+        return text.replace(/^\s+|\s+$/g, "") || "Done.";
+    }
+
+    if (typeof document === "undefined") return { fails: fails, check: check, outcome: outcome };
+
+    function trim(s) { return String(s).replace(/^\s+|\s+$/g, ""); }
+
+    // A form's fields of a name (or id): their values, a box or choice that is not ticked giving none.
+    function fieldValues(form, field) {
+        var els = [].filter.call(form.elements, function (e) { return e.name === field || e.id === field; });
+        if (!els.length) return null;
+        var vals = els.filter(function (e) { return !/^(checkbox|radio)$/.test(e.type) || e.checked; }).map(function (e) { return trim(e.value); });
+        return vals.length ? vals : [""];
+    }
+
+    function show(form, messages, cls, html) {
+        [].forEach.call(form.parentNode.querySelectorAll(".care-outcome"), function (e) { e.parentNode.removeChild(e); });
+        if (!messages.length) return;
+        var list = document.createElement("ul");
+        list.className = "care-outcome " + cls;
+        messages.forEach(function (m) { var li = document.createElement("li"); li[html ? "innerHTML" : "textContent"] = m; list.appendChild(li); });
+        form.parentNode.insertBefore(list, form);
+    }
+
+    // Calls a form's action from the page; the outcome shows above the form (above the list it is in), and the lists
+    // of the page (its tables) are read again; where the page's content has changed shape, all of it.
+    function call(form, submitter) {
+        var data = new FormData(form), r = new XMLHttpRequest(), url = form.getAttribute("action") || location.href;
+        var get = /^get$/i.test(form.getAttribute("method") || ""), holder = form.parentNode.closest("table") || form;
+        if (submitter && submitter.name) data.append(submitter.name, submitter.value);
+        if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
+        r.open(get ? "GET" : "POST", url);
+        r.onload = function () {
+            var text = r.responseText, ok = r.status < 400;
+            if (ok && /<html/i.test(text)) { document.open(); document.write(text); document.close(); return; }
+            var fragment = ok && /^\s*</.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
+            var page = new XMLHttpRequest();
+            page.open("GET", location.href);
+            page.onload = function () {
+                var main = document.getElementById("main"), fresh = new DOMParser().parseFromString(page.responseText, "text/html").getElementById("main");
+                if (page.status === 200 && main && fresh) {
+                    var lists = function (e) { return [].filter.call(e.querySelectorAll("table"), function (t) { return !t.parentNode.closest("table"); }); };
+                    var old = lists(main), now = lists(fresh);
+                    if (old.length === now.length) old.forEach(function (t, i) {
+                        var copy = document.importNode(now[i], true);
+                        t.parentNode.replaceChild(copy, t);
+                        if (t === holder) holder = copy;
+                    });
+                    else main.innerHTML = fresh.innerHTML;
+                    if (!main.contains(holder)) holder = main.firstElementChild || main;
+                    applyProperties();
+                }
+                show(holder, [message], ok ? "notice" : "errors", fragment);
+            };
+            page.send();
+        };
+        r.send(get ? null : data);
+    }
+
+    // The custom-property rules that set a field up: locked, not visible, a default value.
+    function applyProperties() {
+        (window.careRules || []).forEach(function (rule) {
+            var byId = document.getElementById(rule.Field);
+            [].concat([].slice.call(document.getElementsByName(rule.Field)), byId ? [byId] : []).forEach(function (e) {
+                if (rule.Kind === "SetLockedProperty") e.readOnly = true;
+                if (rule.Kind === "SetVisibleProperty") {
+                    e.style.display = "none";
+                    [].forEach.call(document.querySelectorAll("label[for='" + e.id + "']"), function (l) { l.style.display = "none"; });
+                }
+                if (rule.Kind === "SetDefaultValueProperty" && e.value === "" && e.type !== "hidden") e.value = rule.Message;
+            });
+        });
+    }
+
+    document.addEventListener("submit", function (e) {
+        var form = e.target;
+        if (e.defaultPrevented) return;
+        var messages = check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
+            return [].some.call(form.elements, function (el) { return (el.name === f || el.id === f) && el.hasAttribute("data-required"); });
+        });
+        show(form, messages, "errors");
+        if (messages.length) { e.preventDefault(); return; }
+        if (form.hasAttribute("data-call")) { e.preventDefault(); call(form, e.submitter); }
+    });
+    document.addEventListener("DOMContentLoaded", applyProperties);
+    return { fails: fails, check: check, outcome: outcome };
+})();
