@@ -80,8 +80,9 @@ var care = (function () {
     function outcome(status, type, text) {
         var o, m;
         if (status >= 400) {
-            m = /<title>([^<]*)<\/title>/i.exec(text);
-            return "The action failed: " + (m ? m[1] : status);
+            m = /class="exceptionMessage">([^<]*)</.exec(text) || /<title>([^<]*)<\/title>/i.exec(text);
+            return "The action failed: " + (m ? m[1].replace(/&#(\d+);/g, function (e, n) { return String.fromCharCode(+n); })
+                .replace(/&quot;/g, "\"").replace(/&lt;/g, "<").replace(/&gt;/g, ">").replace(/&amp;/g, "&") : status);
         }
         if (/json/.test(type) || /^\s*[\{\["]/.test(text)) {
             try { o = JSON.parse(text); } catch (e) { return text; }
