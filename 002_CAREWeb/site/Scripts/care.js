@@ -171,7 +171,8 @@ var care = (function () {
     document.addEventListener("submit", function (e) {
         var form = e.target;
         if (e.defaultPrevented) return;
-        var messages = check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
+        // A form marked novalidate (a search) is not checked against the rules of the records it finds.
+        var messages = form.noValidate ? [] : check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
             return [].some.call(form.elements, function (el) { return (el.name === f || el.id === f) && el.hasAttribute("data-required"); });
         });
         show(form, messages, "errors");

@@ -4,10 +4,11 @@
 <% Dim name As String = ViewData("FormAction")
    Dim action = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = name) %>
 <% If action IsNot Nothing Then %>
-<% ' An action that answers no page (Json, Content, a Sub or a plain value) is called from the page (data-call, care.js).
+<% ' An action that answers no page (Json, Content, a Sub or a plain value) is called from the page (data-call, care.js);
+   ' a search is not checked against the rules of the records it finds (novalidate).
    Dim answer = action.ReturnType
    Dim called = answer Is GetType(JsonResult) OrElse answer Is GetType(ContentResult) OrElse answer Is GetType(Void) OrElse answer Is GetType(String) OrElse answer.IsPrimitive %>
-<form<%= If(called, " data-call", "") %> method="<%= If(ViewData("FormMethod"), "post") %>" action="<%= Url.Action(name) %>">
+<form<%= If(called, " data-call", "") %><%= If(name = "Search", " novalidate=""novalidate""", "") %> method="<%= If(ViewData("FormMethod"), "post") %>" action="<%= Url.Action(name) %>">
     <% For Each p In action.GetParameters() %>
     <label for="<%= name & "_" & p.Name %>"><%= Html.Encode(p.Name) %></label>
     <input type="text" id="<%= name & "_" & p.Name %>" name="<%= p.Name %>" value="<%= Html.AttributeEncode(If(TypeOf ViewData(p.Name) Is String OrElse Not TypeOf ViewData(p.Name) Is IEnumerable, ViewData(p.Name), "")) %>"<%= If(p.ParameterType.IsValueType AndAlso Nullable.GetUnderlyingType(p.ParameterType) Is Nothing, " data-required=""data-required""", "") %> />
