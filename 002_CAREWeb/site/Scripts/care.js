@@ -128,7 +128,11 @@ var care = (function () {
         r.open(get ? "GET" : "POST", url);
         r.onload = function () {
             var text = r.responseText, ok = r.status < 400;
-            if (ok && /<html/i.test(text)) { document.open(); document.write(text); document.close(); return; }
+            // An answer that is a whole page (a record's form with its errors, or where a redirect led) is shown as the page.
+            if (ok && /<html/i.test(text)) {
+                if (r.responseURL && r.responseURL !== new URL(url, location.href).href) history.replaceState(null, "", r.responseURL);
+                document.open(); document.write(text); document.close(); return;
+            }
             var fragment = ok && /^\s*</.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
             var page = new XMLHttpRequest();
             page.open("GET", location.href);
