@@ -3961,7 +3961,7 @@ CREATE TABLE "tlnkProviderNonOperationalDays" (
     "EntryDate" timestamp,
     "Description" text,
     "ProviderNonOperationalDayTypeID" integer,
-    "NonOperationalDayReimbursed" boolean,
+    "NonOperationalDayReimbursed" boolean DEFAULT false,
     PRIMARY KEY ("ProviderNonOperationalDayID")
 );
 CREATE TABLE "tlkpProviderNonOperationalDayType" (

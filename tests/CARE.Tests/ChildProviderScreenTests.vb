@@ -131,13 +131,18 @@ Public Class ChildProviderScreenTests
     ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
-        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Assert.Contains("name=""ChildID"" type=""text"" value=""" & childID & """", Site.GetPage("/CaseManagement/Schedule/Add/" & childID))
 
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Assert.Contains("/CaseManagement/Schedule/Show/" & scheduleID & """", Site.GetPage("/CaseManagement/Child/Schedules/" & childID))
         Assert.Contains("/CaseManagement/Child/Show/" & childID & """", Site.GetPage("/CaseManagement/Provider/Children/" & providerID))
+        ' The child's old schedule list links Show with the family that the action takes.
+        Dim show = "/CaseManagement/ChildSchedule/Show/" & scheduleID & "?familyID=" & familyID
+        Assert.Contains(show & """", Site.GetPage("/CaseManagement/ChildSchedule/List?childID=" & childID))
+        Assert.Contains("<h2>ChildSchedule", Site.GetPage(show))
         Using db As New CAREEntities
             Dim schedule = db.Schedules.Single(Function(s) s.ID = scheduleID)
             Assert.Equal(providerID, schedule.ProviderID)
@@ -196,6 +201,12 @@ Public Class ChildProviderScreenTests
             Assert.Contains("name=""PaymentTypeID"" type=""text"" value=""" & regularID & """", rowForm)
             Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+            ' A deleted row is gone from the working copy with its days (their delete cascades).
+            Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
+                      "StartTime", "08:00", "StopTime", "12:00", "Hours", "4", "WeeklyHours", "4", "FullTimeRate", "100", "Wednesday", "true")
+            Dim extra = CInt(AttendanceFeeData.Scalar("SELECT max(""ScheduleDetailID"") FROM ""tmpScheduleDetail"" WHERE ""ScheduleID"" = @p0", scheduleID))
+            Assert.Equal("The schedule detail was successfully deleted.", Site.Post(route & "0/Delete/01/" & extra))
+            Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tmpScheduleDetail"" WHERE ""ScheduleDetailID"" = @p0", extra)))
             ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
             Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
             Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
@@ -312,6 +323,27 @@ Public Class ChildProviderScreenTests
                     Assert.Contains("""result"":0", refused)
                     Assert.Contains("Day(s) 08/04/2026 will not be saved.", refused)
                 End Sub))
+    End Sub
+
+    ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them.</summary>
+    <Fact>
+    Public Sub CopiedFederalHolidaysAreFoundByTheirDates()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim screen = "/CaseManagement/ProviderNonOperationalDay/"
+        Site.GetPage(screen & "CopyFedsHolidays?Dates=&Year=2028&ProviderID=" & providerID)
+        Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContent?parentId=" & providerID))
+        Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2028,12/31/2028"))
+    End Sub
+
+    ''' <summary>J058: the provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>
+    <Fact>
+    Public Sub DirectDepositNotificationsAreSummedByNotice()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim notice = "EFT" & TestData.UniqueText()
+        AttendanceFeeData.Scalar("INSERT INTO ""tblProviderDirectDepositNotification"" (""ProviderID"", ""EFTNotificationNo"", ""CheckDate"", ""InvoiceAmount"")
+                                 VALUES (@p0, @p1, '2027-02-05', 100.50), (@p0, @p1, '2027-02-05', 20.25)", providerID, notice)
+        Dim summary = Site.GetPage("/CaseManagement/ProviderDirectDepositNotification/ListSummaryContent?parentId=" & providerID)
+        Assert.Contains("<td>" & notice & "</td><td>2/5/2027</td><td>120.7500</td>", summary)
     End Sub
 
     ''' <summary>The maximum-enrollment check: a provider full with other children's current schedules is reported.</summary>
@@ -540,7 +572,8 @@ Public Class ChildProviderScreenTests
         Dim selector = Net.WebUtility.HtmlDecode(Regex.Match(edit, "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value)
         Assert.Contains(taskName, Site.GetPage(selector))
         Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
-        Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")
+        ' The change answers its Edit page (the task list that the page renders on GET is left out of the POST's answer).
+        Assert.Contains("<h2>Edit ScheduleCompliance</h2>", Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False"))
         Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")
                                               WHERE c.""ScheduleComplianceID"" = @p0 AND c.""DueDate"" = '2027-05-15'", CInt(id)).ToString()
         Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", Site.Post("/CaseManagement/ScheduleComplianceTask/MarkComplete?scheduleComplianceTaskID=" & taskID))

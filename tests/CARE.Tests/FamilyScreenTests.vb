@@ -453,6 +453,9 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyServiceNeedContacts/UpdateDetail", "id", contactID, "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
         Assert.Equal("Boss Bill 12", Sql("SELECT ""ContactName"" || ' ' || ""Extension"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedContactsID"" = " & contactID))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyServiceNeedContacts/DeleteDetail?id=" & contactID))
+        ' A contact made on the contacts' own form lands under its need.
+        Site.Post("/CaseManagement/FamilyServiceNeedContacts/Create?parentId=" & needID, "FamilyServiceNeedID", needID.ToString(), "CommTypeID", "1", "ContactName", "Boss Ann", "PhoneNumber", "5554443333", "Extension", "")
+        Assert.Equal("Boss Ann", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
 
         Site.Post("/CaseManagement/FamilyServiceNeed/Update/" & needID & "?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name)
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeed"" WHERE ""FamilyServiceNeedID"" = " & needID & " AND ""School"" AND NOT ""Employment""")))

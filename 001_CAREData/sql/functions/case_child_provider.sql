@@ -811,6 +811,18 @@ LANGUAGE sql STABLE AS $$
     ORDER BY g."StartDate" DESC, g."ProviderGarnishmentID" DESC
 $$;
 
+-- ProviderDirectDepositNotificationRepository.ListSummary (the provider's direct-deposit notifications): one row a
+-- notification (its EFT number and check date) with the total of its lines.
+CREATE OR REPLACE FUNCTION "ProviderDirectDepositNotification"("criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "EFTNotificationNo" text, "CheckDate" timestamp, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT n."ProviderID", n."EFTNotificationNo", n."CheckDate", sum(n."InvoiceAmount")
+    FROM "tblProviderDirectDepositNotification" n
+    WHERE n."ProviderID" = "criProviderID"
+    GROUP BY n."ProviderID", n."EFTNotificationNo", n."CheckDate"
+    ORDER BY n."CheckDate" DESC, n."EFTNotificationNo"
+$$;
+
 -- ScheduleDetailTempRepository.QuickPickScheduleRateBook: the rates of the provider's rate book that fit a schedule
 -- row: descriptions of the payment type, program and billing category (or of none), whose sibling-discount,
 -- weekend, evening and special-needs flags (0 no, 1 yes, other any) match, the latest rate in effect on the date

@@ -51,8 +51,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
       Dim FamilyServiceNeedContact As FamilyServiceNeedContact = entityRecord
 
-      PropertyList.Add("FamilyEmploymentID")
-      PropertyList.Add("ContactTypeID")
+      PropertyList.Add("FamilyServiceNeedID")
+      PropertyList.Add("CommTypeID")
       PropertyList.Add("ContactName")
       PropertyList.Add("PhoneNumber")
       PropertyList.Add("Extension")
