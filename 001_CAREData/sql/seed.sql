@@ -550,3 +550,6 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
 -- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');
+-- Issue 27 case 9: the schedule's age-bracket notification option (ScheduleRepository.CheckAgeBracket; 0: off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'ScheduleAgeBracket', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'ScheduleAgeBracket');

@@ -518,6 +518,62 @@ Public Class ChildProviderScreenTests
         Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", Site.GetPage(path & "RequiredDocuments/" & id))
     End Sub
 
+    ''' <summary>
+    ''' J072/J071 with their options on: a weekly row whose hours overlap another's on a shared day is refused; the schedule's
+    ''' page tells of the age bracket the child enters before its stop date; its update takes its rows' rates from the rate book.
+    ''' </summary>
+    <Fact>
+    Public Sub ScheduleRowsOverlapNextAgeBracketAndRateBookAreTakenOnWithTheirOptions()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Dim regularID, rateTypeID, detailID, bracketID As Integer
+        Using db As New CAREEntities
+            regularID = db.PaymentTypes.First(Function(t) t.Code = "01").ID
+            Dim rateType As New RateType With {.Name = "Weekly " & TestData.UniqueText()}
+            Dim book As New RateBook With {.Name = "Book " & TestData.UniqueText()}
+            Dim detail As New RateBookDetail With {.RateBook = book, .RateBookDetailDescription = New RateBookDetailDescription With {.Name = "Full week"}}
+            detail.RateBookDetailRates.Add(New RateBookDetailRate With {.EffectiveDate = #1/1/2026#, .StartAge = 0, .StopAge = 13, .RateType = rateType, .FullTimeRate = 275, .PartTimeRate = 150})
+            db.RateBookDetails.AddObject(detail)
+            Dim bracket As New AgeBracket With {.Name = "School age " & TestData.UniqueText(), .MinAge = 7, .MaxAge = 13}
+            db.AgeBrackets.AddObject(bracket)
+            db.SaveChanges()
+            db.Providers.Single(Function(p) p.ID = providerID).RateBookID = book.ID
+            db.SaveChanges()
+            rateTypeID = rateType.ID
+            detailID = detail.ID
+            bracketID = bracket.ID
+        End Using
+        Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/0/Create/01"
+        Dim row = Function(start As String, [stop] As String, day As String) Site.Post(route, "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(),
+            "RateTypeID", rateTypeID.ToString(), "RateBookDetailID", detailID.ToString(), "StartTime", start, "StopTime", [stop], "Hours", "2", "WeeklyHours", "4",
+            "FullTimeRate", "100", day, "true", "Variable", "false")
+        Try
+            ChildProviderData.WithOption("ValidateScheduleTimeOverlap", "1",
+                Sub()
+                    Assert.Contains("successfully updated", row("08:00", "12:00", "Tuesday"))
+                    Assert.Contains("Overlapping Days and/ or times have been entered.", row("11:00", "13:00", "Tuesday"))
+                    Assert.Contains("successfully updated", row("11:00", "13:00", "Wednesday"))
+                End Sub)
+            Site.GetPage("/CaseManagement/Schedule/" & scheduleID & "/Enrollment/SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
+            ChildProviderData.WithOption("ScheduleAgeBracket", "1",
+                Sub() Assert.Contains("The child will turn age 7 on 1/2/2027.", Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID)))
+            ChildProviderData.WithOption("SyncScheduleRateBook", "1",
+                Sub() Site.Post("/CaseManagement/Schedule/Update/" & scheduleID, "ChildID", childID.ToString(), "ProviderID", providerID.ToString(), "ProviderName", "", "ProviderPaymentNotes", "", "StartDate", "01/01/2027",
+                                "StopDate", "06/30/2027", "PrimaryProvider", "true", "IncludeInProjection", "true", "IncludeInFamilyFee", "true", "UpdateChildEnrolledDate", "0"))
+            Using db As New CAREEntities
+                Assert.Equal({"275.0000/150.0000", "275.0000/150.0000"}, db.ScheduleDetails.Where(Function(d) d.Schedule.ID = scheduleID).ToList().
+                             Select(Function(d) d.FullTimeRate.Value.ToString("0.0000") & "/" & d.PartTimeRate.Value.ToString("0.0000")).ToArray())
+            End Using
+        Finally
+            ' The age bracket is the whole agency's: removed.
+            Using db As New CAREEntities
+                db.AgeBrackets.DeleteObject(db.AgeBrackets.Single(Function(b) b.ID = bracketID))
+                db.SaveChanges()
+            End Using
+        End Try
+    End Sub
+
     ''' <summary>A new schedule of a new child with a new provider; its ID.</summary>
     Private Function NewScheduleOfANewChild() As Integer
         Return ChildProviderData.NewSchedule(Site, ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()),

@@ -601,7 +601,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain("April stub", Site.GetPage("/CaseManagement/Family/Documents/" & id))
     End Sub
 
-    ''' <summary>The E-List import: a tab-separated file of a family (F), its income (I), eligibility (E) and need (N) lines
+    ''' <summary>The E-List import: a tab-separated file of a family (F), its income (I), eligibility (E), need (N) and child (C) lines
     ''' makes the family in the chosen division, with its codes turned into the lookups' rows.</summary>
     <Fact>
     Public Sub EListImportAddsTheFamilyWithItsIncomeEligibilityAndNeed()
@@ -613,7 +613,8 @@ Public Class FamilyScreenTests
         Dim lastName = "EL" & TestData.UniqueText()
         Dim family = {"F", "1", "1 Main St", "Ella", lastName, "", "02/03/1990"}.Concat(Enumerable.Repeat("", 18)).Concat({"False", "False", "True", "", "True", "", "False", "", "", "CASE1"}).Concat(Enumerable.Repeat("", 11))
         Dim file = String.Join(vbCrLf, {String.Join(vbTab, family), "I" & vbTab & "1" & vbTab & "01/01/2026" & vbTab & "3" & vbTab & "2500" & vbTab & code & vbTab & "2500",
-                                        "E" & vbTab & "1" & vbTab & code, "N" & vbTab & "1" & vbTab & "A" & vbTab & code}) & vbCrLf
+                                        "E" & vbTab & "1" & vbTab & code, "N" & vbTab & "1" & vbTab & "A" & vbTab & code,
+                                        "C" & vbTab & "1" & vbTab & vbTab & "Cody" & vbTab & lastName & vbTab & "05/06/2021" & vbTab & "False" & vbTab & vbTab & "True" & vbTab & "False" & vbTab & "False" & vbTab & "False" & vbTab & vbTab & vbTab}) & vbCrLf
         Dim page = PostFile("/CaseManagement/UpdateImportEListRecord", "FileLocation", file, "DivisionID", "1")
         Dim id = CInt(Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = '" & lastName & "'"))
         Assert.Contains("/CaseManagement/Family/Show/" & id & """>Ella " & lastName & "</a>", page)
@@ -621,6 +622,7 @@ Public Class FamilyScreenTests
         Assert.Equal("3 2500.0000 E-List wages", Sql("SELECT concat_ws(' ', h.""Size"", i.""IncomeAmount"", s.""IncomeSource"") FROM ""tblFamilyIncomeFeeHistory"" h JOIN ""tlnkFamilyIncome"" i USING (""IncomeFeeID"") JOIN ""tlkpIncomeSource"" s USING (""IncomeSourceID"") WHERE h.""FamilyID"" = " & id))
         Assert.Equal("E-List eligibility", Sql("SELECT ""Eligibility"" FROM ""tlnkFamilyEligibility"" JOIN ""tlkpEligibility"" USING (""EligibilityID"") WHERE ""FamilyID"" = " & id))
         Assert.Equal("E-List need 1", Sql("SELECT ""NeedStatus"" || ' ' || ""FamilyMemberID"" FROM ""tlnkFamilyNeedStatus"" JOIN ""tlkpNeedStatus"" USING (""NeedStatusID"") WHERE ""FamilyID"" = " & id))
+        Assert.Equal("Cody 2021-05-06 True", Sql("SELECT concat_ws(' ', ""FirstName"", ""BirthDate""::date, initcap(""FosterChild""::text)) FROM ""tblChild"" WHERE ""FamilyID"" = " & id))
     End Sub
 
     ''' <summary>The CARE records import: a provider (HP1, its type by code) and a schedule for a child of this system

@@ -9,3 +9,7 @@
     <%= Html.ActionLink("Child", "Show", "Child", New With {.id = Model.ChildID}, Nothing) %> |
     <%= Html.ActionLink("Provider", "Show", "Provider", New With {.id = Model.ProviderID}, Nothing) %>
 </p>
+<%-- The schedule's notifications (ViewData "ScheduleNotifications", ScheduleRepository.Notifications). --%>
+<% For Each note As String In If(TryCast(ViewData("ScheduleNotifications"), IEnumerable(Of String)), New String() {}) %>
+<p class="notification"><%= Html.Encode(note) %></p>
+<% Next %>
