@@ -315,9 +315,11 @@ Public Class FamilyScreenTests
              VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 0, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 0, 1, false)")
         Assert.Contains(">" & invoice & "<", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/Add?parentId=" & id))
 
-        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
+        Dim queued = Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
                   "EffectiveDate", "03/01/2026", "Description", "Test plan", "TotalAmount", "$100.00", "NumberOfPayments", "3", "InvoiceIDs", invoice.ToString())
         Dim queueID = CInt(Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id))
+        ' The queued plan's page offers its Post.
+        Assert.Contains("action=""/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID & """", queued)
         Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
         Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID)
 
@@ -450,6 +452,10 @@ Public Class FamilyScreenTests
         Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
         Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
         Dim contactID = Sql("SELECT ""FamilyServiceNeedContactsID"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
+        ' The need's form offers each contact's change and deletion.
+        Dim edit = Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id)
+        Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/UpdateDetail""", edit)
+        Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/DeleteDetail/" & contactID & """", edit)
         Site.Post("/CaseManagement/FamilyServiceNeedContacts/UpdateDetail", "id", contactID, "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
         Assert.Equal("Boss Bill 12", Sql("SELECT ""ContactName"" || ' ' || ""Extension"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedContactsID"" = " & contactID))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyServiceNeedContacts/DeleteDetail?id=" & contactID))

@@ -19,12 +19,19 @@
     <p><label for="GradesReceived">Grades received</label> <%= Html.TextBox("GradesReceived", d(Model.GradesReceived)) %></p>
     <p><label for="Notes">Notes</label> <%= Html.TextArea("Notes", Model.Notes) %></p>
     <h4>Contacts</h4>
-    <% For Each c As CAREData.FamilyServiceNeedContact In If(ViewData("Contacts"), New List(Of CAREData.FamilyServiceNeedContact)) %>
-    <p><%= Html.Encode(c.ContactName) %> <%= Html.Encode(c.PhoneNumber) %> <%= Html.Encode(c.Extension) %></p>
-    <% Next %>
     <p><input type="hidden" name="ContactRowCount" value="1" />New contact: <input type="text" name="ContactName1" />
        type ID <input type="text" name="ContactTypeID1" />
        phone <input type="text" name="PhoneNumber1" /> ext. <input type="text" name="Extension1" /></p>
     <% If adding Then Html.RenderPartial("_ScheduleInfo", New CAREData.FamilyServiceNeedSchedule) %>
     <input type="submit" value="Save" />
 </form>
+<%-- The need's contacts, each changed (FamilyServiceNeedContacts/UpdateDetail: id and the line's fields) or deleted (DeleteDetail). --%>
+<% For Each c As CAREData.FamilyServiceNeedContact In If(ViewData("Contacts"), New List(Of CAREData.FamilyServiceNeedContact)) %>
+<form method="post" action="<%= Url.Action("UpdateDetail", "FamilyServiceNeedContacts") %>">
+    <input type="hidden" name="id" value="<%= c.ID %>" />
+    <p>Contact <%= Html.TextBox("ContactName", c.ContactName, New With {.id = "ContactName_" & c.ID}) %> type ID <%= Html.TextBox("ContactTypeID", c.CommTypeID, New With {.id = "ContactTypeID_" & c.ID}) %>
+       phone <%= Html.TextBox("PhoneNumber", c.PhoneNumber, New With {.id = "PhoneNumber_" & c.ID}) %> ext. <%= Html.TextBox("Extension", c.Extension, New With {.id = "Extension_" & c.ID}) %>
+       <input type="submit" value="Update contact" /></p>
+</form>
+<form method="post" action="<%= Url.Action("DeleteDetail", "FamilyServiceNeedContacts", New With {.id = c.ID}) %>"><input type="submit" value="Delete contact" /></form>
+<% Next %>
