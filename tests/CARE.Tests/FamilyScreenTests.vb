@@ -185,6 +185,31 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
+    ''' <summary>J035/J034: a notice's page offers its schedules (by the notice's type) and the action form of each action it is
+    ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
+    <Fact>
+    Public Sub NoticePageOffersItsSchedulesActionFormsAndReferrals()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (2, 'Subsidy notice') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Ref" & TestData.UniqueText()), format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'").ToString()
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
+        Try
+            Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
+                      "NOAText", "Referral", "FamilyNOATypeID", "2", "Referral", "true", "InitialApproval", "true")
+            Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+            Dim links = Regex.Matches(Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & noa), "href=""(/CaseManagement/FamilyNOA[^""]*)""").Cast(Of Match)().
+                Select(Function(m) Net.WebUtility.HtmlDecode(m.Groups(1).Value)).ToList()
+            Assert.Contains("name=""FamilyNOAID""", Site.GetPage(links.Single(Function(l) l.Contains("/ScheduleSelector/") AndAlso l.Contains("NOATypeID=2"))))
+            Assert.Contains("name=""TrustlineRegistered""", Site.GetPage(links.Single(Function(l) l.Contains("selectedAction=InitialApproval&DALLAFENFormatID=8"))))
+            Dim referral = Site.GetPage(links.Single(Function(l) l.Contains("selectedNOATypeID=2&selectedAction=Referral")))
+            Dim add = Regex.Match(referral, "href=""(/CaseManagement/FamilyNOA_DALLAFEN_TALREVAN_ST109/Add\?parentId=" & noa & ")""").Groups(1).Value
+            Assert.Contains("name=""Providername""", Site.GetPage(add))
+            Site.Post(add.Replace("/Add", "/Create"), "FamilyNOAID", noa.ToString(), "Providername", "Vacant Care", "DueDate", "04/01/2026", "Contactname", "Pat", "Phonenumber", "(555) 123-4567")
+            Assert.Contains("<td>5551234567</td>", Site.GetPage(links.Single(Function(l) l.Contains("TALREVAN_ST109/List?parentId=" & noa))))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format & "' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
+        End Try
+    End Sub
+
     ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required and ST1-10A documents; its
     ''' request for documentation leaves a reminder and a case note naming them; a VALSATRO ST112 form keeps each child's
     ''' days and hours of care; the hours text copies the child's schedule memo; templates of its type and action are offered.</summary>
