@@ -185,6 +185,26 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
+    ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
+    ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
+    <Fact>
+    Public Sub DashboardSearchOffersItsOptionsAndFindsBeyondTheUsersOwnFamilies()
+        Dim name = "Dash" & TestData.UniqueText(), id = AddFamily(name)
+        Dim search = Function(limit As String) Site.Post("/CaseManagement/Home/families", "search", "true", "FamilySearchQuery", name, "FamilyFilter_LimitToUser", limit,
+                                                          "FamilyFilter_FamilyName", "true,false", "FamilyFilter_TermShow", "2")
+        Dim limited = search("true,false")
+        Assert.Contains("name=""FamilyFilter_LimitToUser"" type=""checkbox""", limited)
+        Assert.Contains("<select name=""FamilyFilter_TermShow"">", limited)
+        Assert.DoesNotContain("<td>" & id & "</td>", limited)
+        Try
+            Dim found = search("false")
+            Assert.Contains("<td>" & id & "</td>", found)
+            Assert.DoesNotContain("checked=""checked"" id=""FamilyFilter_LimitToUser""", found)
+        Finally
+            search("true,false")
+        End Try
+    End Sub
+
     ''' <summary>J035/J034: a notice's page offers its schedules (by the notice's type) and the action form of each action it is
     ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
     <Fact>

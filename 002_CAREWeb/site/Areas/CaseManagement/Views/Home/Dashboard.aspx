@@ -12,6 +12,28 @@
         <input type="hidden" name="search" value="true" />
         <label for="<%= queryField %>">Search <%= recordType %></label>
         <input type="text" id="<%= queryField %>" name="<%= queryField %>" value="<%= Html.AttributeEncode(Session(queryField)) %>" />
+        <%-- The search's options, the user's preferences that HomeController.SetFilterOptions reads (<Type>Filter_<Name>):
+             a check box each (limit to my own families/children/providers, the fields searched), a choice for the
+             terminated (denied, inactive children) ones shown. --%>
+        <% Dim prefix As String = If(recordType = "children", "ChildFilter_", If(recordType = "providers", "ProviderFilter_", "FamilyFilter_"))
+           Dim filters = TryCast(ViewData(prefix.Replace("Filter_", "Filters")), IDictionary(Of String, CAREData.UserPreference))
+           Dim choices As New Dictionary(Of String, String()) From {{"TermShow", {"2", "All", "1", "Active", "0", "Terminated"}},
+               {"Denied", {"2", "All", "0", "Not denied", "1", "Denied"}}, {"ChildInactive", {"2", "All children", "1", "Active children", "0", "Inactive children"}}} %>
+        <% If filters IsNot Nothing Then %>
+        <fieldset><legend>Search options</legend>
+        <% For Each f In filters.Values %>
+            <% If choices.ContainsKey(f.Name) Then %>
+            <label><%= Html.Encode(f.Name) %> <select name="<%= prefix & f.Name %>">
+                <% For i = 0 To choices(f.Name).Length - 1 Step 2 %>
+                <option value="<%= choices(f.Name)(i) %>"<%= If(f.Value = choices(f.Name)(i), " selected=""selected""", "") %>><%= choices(f.Name)(i + 1) %></option>
+                <% Next %>
+            </select></label>
+            <% Else %>
+            <label><%= Html.CheckBox(prefix & f.Name, String.Equals(f.Value, "True", StringComparison.OrdinalIgnoreCase)) %> <%= Html.Encode(If(f.Name = "LimitToUser", "Limit to my own", f.Name)) %></label>
+            <% End If %>
+        <% Next %>
+        </fieldset>
+        <% End If %>
         <input type="submit" value="Search" />
     </form>
 
