@@ -172,6 +172,32 @@ Public Class SetupScreenTests
     End Sub
 
     <Fact>
+    Public Sub RateBookRatesOfAnEffectiveDateAreListedAndOpenedByTheirToken()
+        Dim tag = TestData.UniqueText()
+        Dim book = Regex.Match(Site.Post("/Setup/RateBook/Create?parentId=0", "ProviderID", "", "Name", "Book " & tag), "/Setup/RateBook/Edit/(\d+)\?").Groups(1).Value
+        Dim description = Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", "Care " & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
+        Dim detail = Site.Post("/Setup/RateBook/CreateDetailRate", "RateBookID", book, "RateBookDetailID", "0", "DescriptionID", description, "RateBookDetailDisplay", "1", "Mode", "Add", "NewEffectiveDate", "01/01/2036")
+        Dim detailID = Regex.Match(detail, "id=""RateBookDetailRate_RateBookDetailID"" name=""RateBookDetailID"" value=""(\d+)""").Groups(1).Value
+        Site.Post("/Setup/RateBook/SaveRateBookDetailRate", "RateBookDetailID", detailID, "EffectiveDate", "01/01/2036", "RateDisplay", "1", "StartAge", "0", "StopAge", "24", "FullTimeRateDaily", "45.5")
+
+        ' The rates page renders its listing (RateBookDetailRateListing), whose rows link the token actions.
+        Dim rates = Site.GetPage("/Setup/RateBook/RateBookDetailRate?RateBookDetailID=" & detailID & "&EffectiveDate=01/01/2036&RateBookDetailDisplay=1")
+        Dim Link = Function(action As String) WebUtility.HtmlDecode(Regex.Match(rates, "href=""(/Setup/RateBook/" & action & "\?TokenID=0.0000_24.0000&[^""]+)""").Groups(1).Value)
+        Assert.Contains("45.5", Site.GetPage(Link("ShowRateBookDetailRate")))
+        Assert.Contains("name=""String_ID"" value=""0.0000_24.0000""", Site.GetPage(Link("EditDetailRate")))
+    End Sub
+
+    <Fact>
+    Public Sub AVacationAddedFromItsTemplateLandsUnderIt()
+        Dim tag = TestData.UniqueText()
+        Dim template = Regex.Match(Site.Post("/Setup/SchoolTrackTemplate/Create?parentId=0", "Name", "Track " & tag), "/Setup/SchoolTrackTemplate/Edit/(\d+)\?").Groups(1).Value
+        Dim add = Site.GetPage("/Setup/SchoolTrackVacationTemplate/AddVacationTemplate?TemplateID=" & template)
+        Assert.Contains("name=""SchoolTrackTemplateID"" type=""text"" value=""" & template & """", add)
+        Site.Post(FormAction(add), Filled(add, tag, "Break " & tag))
+        Assert.Contains("Break " & tag, Site.GetPage("/Setup/SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID?TemplateID=" & template))
+    End Sub
+
+    <Fact>
     Public Sub AgencyIsAddedGivenALogoEditedAndDeleted()
         Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
         PostWithFiles("/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")

@@ -1,10 +1,12 @@
 <%@ Page Title="List" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <%-- The list of a screen, rendered in place by its content action: ListContent for List, and likewise
-         SchoolListContent for SchoolList, ListContentByEffectiveDate for ListByEffectiveDate; that action's
+         SchoolListContent for SchoolList, ListContentByEffectiveDate for ListByEffectiveDate, and for an action
+         without List in its name its Listing (RateBookDetailRateListing for RateBookDetailRate); that action's
          parameters are taken from the ViewData values of their names. --%>
     <%
-        Dim content = CStr(ViewContext.RouteData.Values("action")).Replace("List", "ListContent")
+        Dim action = CStr(ViewContext.RouteData.Values("action"))
+        Dim content = If(action.Contains("List"), action.Replace("List", "ListContent"), action & "Listing")
         Dim method = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = content)
         If method Is Nothing Then content = "ListContent" : method = ViewContext.Controller.GetType().GetMethod("ListContent")
         Dim values As New RouteValueDictionary

@@ -24,6 +24,19 @@
     If Not edits.Any(Function(m) m.GetParameters().Any(Function(q) String.Equals(q.Name, keyParam, StringComparison.OrdinalIgnoreCase))) Then keyParam = "id"
     ' familyID: the family of a list whose actions take it (FamilyNOA); Edit where the controller has one.
     Dim Row = Function(id As String) New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}, {"familyID", ViewContext.RouteData.Values("familyID")}}
+    ' Rows keyed by a token (a text ID) open through the controller's actions that take it as TokenID (a rate book
+    ' detail's age brackets: ShowRateBookDetailRate, EditDetailRate), their other parameters from the row, else the request.
+    Dim tokenActions = ViewContext.Controller.GetType().GetMethods().Where(Function(m) itemType IsNot Nothing AndAlso itemType.GetProperty(If(keyName, ""))?.PropertyType Is GetType(String) AndAlso m.GetParameters().Any(Function(q) q.Name = "TokenID")).ToList()
+    Dim Link = Function(verb As String, item As Object, id As String) As String
+                   Dim action = tokenActions.FirstOrDefault(Function(m) m.Name.StartsWith(verb))
+                   If action Is Nothing Then Return Url.Action(verb, Row(id))
+                   Dim values As New RouteValueDictionary From {{"TokenID", id}}
+                   For Each q In action.GetParameters().Where(Function(x) x.Name <> "TokenID")
+                       Dim p = item.GetType().GetProperty(q.Name)
+                       values(q.Name) = If(p IsNot Nothing, p.GetValue(item, Nothing), Request(q.Name))
+                   Next
+                   Return Url.Action(action.Name, values)
+               End Function
     Dim Cell As Func(Of Object, String, String) =
         Function(item, name)
             Dim p = item.GetType().GetProperty(name)
@@ -43,8 +56,8 @@
     <tr>
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>
-            <a href="<%= Url.Action("Show", Row(id)) %>">Show</a>
-            <% If edits.Count > 0 Then %><a href="<%= Url.Action("Edit", Row(id)) %>">Edit</a><% End If %>
+            <a href="<%= Link("Show", item, id) %>">Show</a>
+            <% If edits.Count > 0 Then %><a href="<%= Link("Edit", item, id) %>">Edit</a><% End If %>
             <form method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
         </td>
     </tr>

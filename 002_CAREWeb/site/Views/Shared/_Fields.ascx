@@ -8,9 +8,10 @@
     Dim audit = New String() {"EntryDate", "EntryUserID", "UpdateDate", "UpdateUserID"}
     Dim showOnly = ViewData("FieldsReadOnly") IsNot Nothing
     ' On a sub-screen's Add, the parent's key (the longest "<X>ID" whose X begins the controller's name, else is in it:
-    ' ClassroomID on ProviderClassroomLogNote) starts as the parent.
+    ' ClassroomID on ProviderClassroomLogNote; else whose X's words stand in it in order: SchoolTrackTemplateID on
+    ' SchoolTrackVacationTemplate) starts as the parent.
     Dim parentId = CInt(If(ViewData("parentId"), 0)), screen = CStr(ViewContext.RouteData.Values("controller"))
-    Dim parentKey = If(Model Is Nothing, Nothing, Model.GetType().GetProperties().Select(Function(q) q.Name).Where(Function(n) n.Length > 2 AndAlso n.EndsWith("ID") AndAlso screen.Contains(n.Substring(0, n.Length - 2))).OrderByDescending(Function(n) screen.StartsWith(n.Substring(0, n.Length - 2))).ThenByDescending(Function(n) n.Length).FirstOrDefault())
+    Dim parentKey = If(Model Is Nothing, Nothing, Model.GetType().GetProperties().Select(Function(q) q.Name).Where(Function(n) n.Length > 2 AndAlso n.EndsWith("ID") AndAlso screen Like "*" & System.Text.RegularExpressions.Regex.Replace(n.Substring(0, n.Length - 2), "(?<=[a-z])(?=[A-Z])", "*") & "*").OrderByDescending(Function(n) screen.Contains(n.Substring(0, n.Length - 2))).ThenByDescending(Function(n) screen.StartsWith(n.Substring(0, n.Length - 2))).ThenByDescending(Function(n) n.Length).FirstOrDefault())
 %>
 <% If Model IsNot Nothing Then %>
 <table class="fields">
