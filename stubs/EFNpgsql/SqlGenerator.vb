@@ -604,6 +604,11 @@ Friend NotInheritable Class SqlGenerator
                 Return f.Function.Name.ToLowerInvariant() & "(" & String.Join(", ", a) & ")"
             Case "Ceiling" : Return "ceil(" & a(0) & ")"
             Case "Truncate" : Return "trunc(" & String.Join(", ", a) & ")"
+            ' Bitwise operators on integers (VB's And, Or, Xor, Not on numbers), as SQL Server's &, |, ^, ~.
+            Case "BitwiseAnd" : Return "(" & a(0) & " & " & a(1) & ")"
+            Case "BitwiseOr" : Return "(" & a(0) & " | " & a(1) & ")"
+            Case "BitwiseXor" : Return "(" & a(0) & " # " & a(1) & ")"
+            Case "BitwiseNot" : Return "(~" & a(0) & ")"
         End Select
         Throw New NotSupportedException("EFNpgsql: function Edm." & f.Function.Name)
     End Function

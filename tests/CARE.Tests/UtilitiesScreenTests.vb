@@ -76,7 +76,8 @@ Public Class UtilitiesScreenTests
                                                  "CanView", canView, "CanAdd", "false", "CanEdit", "false", "CanDelete", "false"}
         Dim refused = "Security rights for this form have not been granted."
 
-        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false"))
+        ' Saved and shown (the repository's Find reads "FamilyID = id And UserID", a bitwise And).
+        Assert.Contains("<p id=""right"">Family " & familyID & ":", Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false")))
         Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
         Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
         Site.Post("/Utilities/UserRestrictedRights/Update/" & familyID & "?parentId=" & userID, right("true"))
@@ -116,6 +117,13 @@ Public Class UtilitiesScreenTests
             Threading.Thread.Sleep(500)
         Next
         Assert.Equal(3, CInt(status))
+    End Sub
+
+    <Fact>
+    Public Sub TheTextScreenOfAFamilyListsItsCellPhoneInAnyLanguage()
+        Dim phone = "555" & New Random().Next(2000000, 9999999).ToString()
+        Dim familyID = NewFamily(phone, 1)
+        Assert.Contains("<option value=""" & familyID & "-02"">", Site.GetPage("/Utilities/SMSUtility/Criteria?ObjectTypeID=0&ObjectID=" & familyID))
     End Sub
 
     <Fact>
@@ -259,6 +267,8 @@ Public Class UtilitiesScreenTests
         Assert.Contains("SignatureCriteriaForm/" & reportID, Site.GetPage("/Utilities/Family9600SignatureQueue"))
         Assert.Contains("Success", Site.Post("/Utilities/Family9600SignatureQueue/SaveSignature", "ReportID", reportID.ToString(), "Signature", "signed"))
         Assert.Equal("signed", Sql("SELECT ""Image"" FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0", reportID))
+        Dim signedByStaff = "<td>(\w*)</td>\s*<td><a href=""[^""]*/SignatureCriteriaForm/" & reportID & """"
+        Assert.Equal("True", Regex.Match(Site.GetPage("/Utilities/Family9600SignatureQueue"), signedByStaff).Groups(1).Value)
     End Sub
 
     <Fact>

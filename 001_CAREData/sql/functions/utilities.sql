@@ -234,14 +234,17 @@ BEGIN
 END
 $$;
 
--- The family's 9600 applications, with the family's primary parent's name.
+-- The family's 9600 applications, with the family's primary parent's name; signed by staff once a staff signature is
+-- saved for it (tbl9600ReportImage.Image, the signature queue's SaveSignature).
 CREATE OR REPLACE FUNCTION "Family_lstELCD9600"("criFamilyID" integer DEFAULT NULL)
 RETURNS TABLE ("C9600ReportID" integer, "FamilyID" integer, "EffectiveDate" timestamp, "ApplicationType" smallint,
     "PrintAddress" smallint, "SectionVIIEligibilityStatus" smallint, "EntryUserID" integer, "EntryDate" timestamp,
     "SignedInPortal" boolean, "SignedByStaff" boolean, "FirstName" text, "LastName" text)
 LANGUAGE sql STABLE AS $$
     SELECT r."9600ReportID", r."FamilyID", r."EffectiveDate", r."ApplicationType", r."PrintAddress",
-           r."SectionVIIEligibilityStatus", r."EntryUserID", r."EntryDate", r."SignedInPortal", r."SignedByStaff",
+           r."SectionVIIEligibilityStatus", r."EntryUserID", r."EntryDate", r."SignedInPortal",
+           coalesce(r."SignedByStaff", false) OR EXISTS (SELECT 1 FROM "tbl9600ReportImage" i
+               WHERE i."9600ReportID" = r."9600ReportID" AND coalesce(i."Image", '') <> ''),
            f."PrimaryFirstName", f."PrimaryLastName"
     FROM "tbl9600Report" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
     WHERE coalesce("criFamilyID", 0) = 0 OR r."FamilyID" = "criFamilyID"
@@ -251,7 +254,8 @@ $$;
 -- SMS: the cell phones a text can go to. ID is "<id>-<code>": for families 02 the primary and 03 the secondary cell
 -- (id the family's), 01 a child's emergency contact and 04 a family phone entry; for providers 02 the provider's
 -- cell and 04 a provider phone entry. Only families/providers that take text messages. criObjectTypeID 0 families,
--- 1 providers; criObjectID one of them (0 or empty: all); the other criteria, when given, narrow the list.
+-- 1 providers; criObjectID one of them (0 or empty: all); the other criteria, when given, narrow the list (language 0:
+-- any, as the Criteria screen passes it).
 CREATE OR REPLACE FUNCTION "SMSUtility_lstFamilyProvider"("criObjectTypeID" integer DEFAULT NULL, "criObjectID" integer DEFAULT NULL,
     "criName" text DEFAULT NULL, "criZipCode" integer DEFAULT NULL, "criProvideTypeID" integer DEFAULT NULL,
     "criProviderID" integer DEFAULT NULL, "criSpecialist" text DEFAULT NULL, "criClassroom" text DEFAULT NULL,
@@ -268,7 +272,7 @@ LANGUAGE sql STABLE AS $$
           AND (coalesce("criZipCode", 0) = 0 OR f."ZipCode" LIKE "criZipCode"::text || '%')
           AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
           AND (coalesce("criCountyID", 0) = 0 OR f."FIPSCountyID" = "criCountyID")
-          AND (coalesce("criLanguage", '') = '' OR EXISTS (SELECT 1 FROM "tlkpNativeLanguage" l
+          AND (coalesce("criLanguage", '') IN ('', '0') OR EXISTS (SELECT 1 FROM "tlkpNativeLanguage" l
                WHERE l."NativeLanguageID" = f."PrimaryNativeLanguageID" AND l."NativeLanguageCode" = "criLanguage"))
           AND ("criCertStopDateFrom" IS NULL OR f."CertStopDate" >= "criCertStopDateFrom")
           AND ("criCertStopDateTo" IS NULL OR f."CertStopDate" <= "criCertStopDateTo")
