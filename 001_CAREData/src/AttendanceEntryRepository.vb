@@ -217,7 +217,8 @@ Public Class AttendanceEntryRepository
         Dim ChildSpecified As Boolean? = If(childID > 0, True, False)
         Dim ProviderSpecified As Boolean? = If(providerID > 0, True, False)
         Dim datesSpecified As Boolean?
-        If ChildSpecified And ProviderSpecified Then
+        ' Without a child (bulk entry by provider or classroom), the days of the provider's children.
+        If ProviderSpecified And (ChildSpecified Or childID Is Nothing) Then
             datesSpecified = If(startDate Is Nothing, False, If(stopDate Is Nothing, False, True))
         Else
             datesSpecified = False
@@ -226,7 +227,7 @@ Public Class AttendanceEntryRepository
 
 
             Dim query = From att In Entities.AttendanceEntries.Include("Child").Include("Provider").Include("CareTime").Include("PaymentType") _
-                          Where att.Child.ID = childID And att.Provider.ID = providerID And att.AttendanceDate <= stopDate And att.AttendanceDate >= startDate Select New With {.AttendanceEntry = att, .AttendanceEntryDetails = att.AttendanceEntryDetails}
+                          Where (att.Child.ID = childID Or childID Is Nothing) And att.Provider.ID = providerID And att.AttendanceDate <= stopDate And att.AttendanceDate >= startDate Select New With {.AttendanceEntry = att, .AttendanceEntryDetails = att.AttendanceEntryDetails}
 
             Dim attList = New List(Of AttendanceEntryDisplay)
             For Each a In query

@@ -326,7 +326,9 @@ Public Class CashReceiptEntryRepository
     End Function
 
     Public Function CheckReferenceNumber(ByVal familyID As Integer?, ByVal referenceNumber As String) As Integer
-        If (Entities.CashReceiptEntries.FirstOrDefault(Function(s) s.FamilyID = familyID And s.ReferenceNumber = referenceNumber)) IsNot Nothing Then
+        ' A reference of the receipts being entered, or of one already posted to the family's ledger.
+        If (Entities.CashReceiptEntries.FirstOrDefault(Function(s) s.FamilyID = familyID And s.ReferenceNumber = referenceNumber)) IsNot Nothing OrElse
+           Entities.FamilyFeeHistoryItems.Any(Function(l) l.FamilyID = familyID And l.ReferenceNumber = referenceNumber) Then
             Return 1
         Else
             Return 0

@@ -65,6 +65,22 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
+    Public Sub J076_BulkAttendanceOfAProvidersChildrenWithAndWithoutAClassroomIsListedAndSubmitted()
+        Dim d As New AttendanceFeeData
+        Dim classroom = CStr(AttendanceFeeData.Scalar("INSERT INTO ""tblClassroom"" (""ProviderID"",""ClassName"",""MentalHealthCare"") VALUES (@p0,'Room',false) RETURNING ""ClassroomID""", d.ProviderID))
+        AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""ClassroomID"" = @p0 WHERE ""ScheduleID"" = @p1", CInt(classroom), d.ScheduleID)
+        For Each week In {({"", "03/03/2025", "03/07/2025"}), ({classroom, "03/10/2025", "03/14/2025"})}
+            Dim criteria As String() = {"ProviderID", d.ProviderID, "ClassroomID", week(0), "StartDate", week(1), "StopDate", week(2), "AttView", "4"}
+            Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
+            Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
+            Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
+            Dim submit = Regex.Match(grid, "<form id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
+            Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
+        Next
+        Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
+    End Sub
+
+    <Fact>
     Public Sub J077_SubmittedAttendanceIsFoundInHistoryAndDeleted()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
@@ -144,6 +160,7 @@ Public Class AttendanceFeeScreenTests
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", "1", "UserID", "1")
         Assert.Equal(24D, d.Balance())
         Assert.Equal(-60D, CDec(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""tblARLedger"" WHERE ""InvoiceID"" = @p0 AND ""ReferenceNo"" = @p1", invoice, "CK" & d.FamilyID)))
+        Assert.Contains("""exists"":1", Site.GetPage($"/FamilyFee/CashReceiptEntry/CheckReferenceNumber?familyID={d.FamilyID}&referenceNumber=CK{d.FamilyID}"))
         Dim print = Site.GetPage("/FamilyFee/CashReceiptEntry/Print?UserID=1")
         Dim printAction = Regex.Match(print, "<form method=""post"" action=""([^""]*)""").Groups(1).Value
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, printAction, SiteFixture.Form("UserID", "1", "FamilyID", CStr(d.FamilyID), "ReferenceNo", "CK" & d.FamilyID, "ExportFormat", "PDF")))
@@ -179,8 +196,13 @@ Public Class AttendanceFeeScreenTests
     <Fact>
     Public Sub J084_ProjectedFeesListOverADateRange()
         Dim d As New AttendanceFeeData
-        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 5, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1)",
-                                  d.FamilyID, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        ' The family screen runs the projection where the option is on.
+        Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "1")
+        Try
+            Site.GetPage($"/CaseManagement/Family/FamilyFeeProjectionResult?FamilyID={d.FamilyID}&EffectiveDate=03/01/2025&CalledByNOA=0")
+        Finally
+            Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "0")
+        End Try
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
     End Sub

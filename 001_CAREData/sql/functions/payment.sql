@@ -50,7 +50,8 @@ $$;
 -- hours): hours for an hourly rate, days for a daily one, a fifth of the days for a weekly one, the month's share of
 -- days for a monthly one. The care time follows the hours a day (tlkpCareTime); the rate is the detail's full or
 -- part time rate, capped at the RMR (RMRCapped). The family's co-payment for the care time is taken off each unit.
--- Options 3 to 5 (family fees) are the family fee part's (spCalc_FamilyFee).
+-- Options 3 to 5 (family fees) are the family fee part's (spCalc_FamilyFee); criPreviouslyBilled comes as a Short
+-- from the fee entry and as an Integer from the projections, so it is an integer.
 -- Option 2 (the budget projection) is the projection report's (spCalc_Projection).
 CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug" integer DEFAULT NULL,
     "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -58,7 +59,7 @@ CREATE OR REPLACE FUNCTION "spCalc"("criOption" integer DEFAULT NULL, "criDebug"
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criUseAttendance" boolean DEFAULT NULL,
     "criIncludeAttendance" integer DEFAULT NULL, "criProgramGroupID" integer DEFAULT NULL, "criVariable" smallint DEFAULT NULL,
-    "criPreviouslyBilled" smallint DEFAULT NULL) RETURNS integer
+    "criPreviouslyBilled" integer DEFAULT NULL) RETURNS integer
 LANGUAGE plpgsql AS $$
 DECLARE
     n integer := 0;

@@ -25,7 +25,7 @@
         <% If v = 4 Then %><label>Classroom ID <input name="ClassroomID" /></label><% End If %>
         <label>Start <input name="StartDate" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate") %>" /></label>
         <input type="hidden" name="AttView" value="<%= v %>" />
-        <button type="button" onclick="run('CalculateAttendance','ShowDetail')">Calculate</button>
+        <button type="button" onclick="run('<%= If(v = 4, "CalculateBulkAttendance", "CalculateAttendance") %>','ShowDetail')">Calculate</button>
     <% End If %>
     </form>
     <div id="message"></div>

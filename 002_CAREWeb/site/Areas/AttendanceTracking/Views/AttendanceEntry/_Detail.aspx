@@ -11,7 +11,9 @@
                       Next
                       Return sb.ToString()
                   End Function %>
-<form id="attendance" method="post" action="<%= Url.Action(If(daily, "SubmitAttendanceDaily", "SubmitAttendance")) %>">
+<%  ' The month and classroom grid (AttView 4: a provider's children, of a classroom or all) is submitted in bulk.
+    Dim bulk As Boolean = Not daily AndAlso Request("AttView") = "4" %>
+<form id="attendance" method="post" action="<%= Url.Action(If(daily, "SubmitAttendanceDaily", If(bulk, "SubmitAttendanceBulk", "SubmitAttendance"))) %>">
 <% If daily Then %>
     <input type="hidden" name="ProviderIDCriteria" value="<%= Request("ProviderID") %>" />
     <input type="hidden" name="ChildIDCriteria" value="<%= Request("ChildID") %>" />
@@ -24,6 +26,7 @@
     <input type="hidden" name="View" value="<%= Request("AttView") %>" />
     <input type="hidden" name="startMonth" value="<%= startDate.Month %>" /><input type="hidden" name="startDay" value="<%= startDate.Day %>" /><input type="hidden" name="startYear" value="<%= startDate.Year %>" />
     <input type="hidden" name="stopMonth" value="<%= stopDate.Month %>" /><input type="hidden" name="stopDay" value="<%= stopDate.Day %>" /><input type="hidden" name="stopYear" value="<%= stopDate.Year %>" />
+    <% If bulk Then %><input type="hidden" name="StartDateCriteria" value="<%= Request("StartDate") %>" /><input type="hidden" name="StopDateCriteria" value="<%= Request("StopDate") %>" /><% End If %>
     <label>Pass validation <select name="PassValidation"><option value="false">No</option><option value="true">Yes</option></select></label>
 <% End If %>
 <table>
