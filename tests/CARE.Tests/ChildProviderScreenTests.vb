@@ -426,6 +426,18 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
     End Sub
 
+    ''' <summary>J057: a provider that a garnishment pays to is deleted, and the garnishment that paid it goes with it.</summary>
+    <Fact>
+    Public Sub DeletedProviderTakesTheGarnishmentsPayingItAlong()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim payee = ChildProviderData.NewProvider(Site, "Payee " & TestData.UniqueText())
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Garnishments/Create", "ProviderID", providerID.ToString(), "GarnishmentType", "1", "GarnishmentRate", "10",
+                  "GarnishmentTotal", "500", "StartDate", "01/01/2027", "StopDate", "12/31/2027", "PayTo", payee.ToString())
+        Site.Post("/CaseManagement/Provider/Delete/" & payee)
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = {payee}")))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {providerID}")))
+    End Sub
+
     ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
     ''' kept), found by the search and deleted.</summary>
     <Fact>

@@ -144,6 +144,35 @@ Public Class PaymentScreenTests
         Assert.Contains("<td>Yes</td><td>Yes</td><td>1,080.00</td>", Site.GetPage(Area & list))
     End Sub
 
+    ''' <summary>J089: with DirectDepositExportFormat 2 the direct deposit export is the ACH file: 94-character records in
+    ''' blocks of ten, the provider's account credited with the voucher (1,080.00), and the batch's and file's totals.</summary>
+    <Fact>
+    Public Sub DirectDepositExportInTheACHLayoutCreditsTheProvidersAccount()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        PaymentCase.Scalar($"UPDATE ""tblProvider"" SET ""DirectDeposit"" = true, ""BankTransitNumber"" = '121000358', ""BankAccountNumber"" = 'A{c.Child}' WHERE ""ProviderID"" = {c.Provider}")
+        Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""TransitNumber"", ""BankAccountNumber"", ""BankName"", ""NextCheckNumber"")
+            VALUES ('D{c.Tag}', 'Deposits', '011000015', '9', 'First Bank', 700) RETURNING ""BankAccountID""")
+        Dim format = PaymentCase.Scalar("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '2' WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        Try
+            Dim lines = Site.Post(Area & "ProviderPaymentHistory/DirectDepositExport", "DivisionID", "0", "ChildID", c.Child, "DataSource", "1",
+                                  "CheckBankAccountID", bank.ToString(), "StartingCheckNumber", "", "CheckDate", "12/2/2026").TrimEnd().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal(10, lines.Length)
+            Assert.All(lines, Sub(line) Assert.Equal(94, line.Length))
+            Assert.StartsWith("101 011000015", lines(0))
+            Assert.StartsWith("5220", lines(1))
+            Assert.Equal("622121000358" & $"A{c.Child}".PadRight(17) & "0000108000" & c.Provider.PadRight(15) & $"PROVIDER T{c.Tag.ToUpper()}".PadRight(22) & "  001100001" & "0000001", lines(2))
+            Assert.StartsWith("82200000010012100035000000000000000000108000", lines(3))
+            Assert.StartsWith("9000001000001000000010012100035000000000000000000108000", lines(4))
+            Assert.Equal(New String("9"c, 94), lines(9))
+            Assert.Equal(700, CInt(PaymentCase.Scalar($"SELECT k.""CheckNumber"" FROM ""tblAPLedger"" l JOIN ""tblCheck"" k ON k.""CheckID"" = l.""CheckID"" WHERE l.""ChildID"" = {c.Child} LIMIT 1")))
+        Finally
+            PaymentCase.Scalar($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{format}' WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        End Try
+    End Sub
+
     Private Shared Function CountOf(text As String, part As String) As Integer
         Return (text.Length - text.Replace(part, "").Length) \ part.Length
     End Function

@@ -21,6 +21,14 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProgramName"
 $$;
 
+-- ProviderRepository.Delete: before the provider is deleted, the garnishments that pay to it (PayTo) go, since
+-- their payee is gone.
+CREATE OR REPLACE FUNCTION "sdelProvider_ProviderGarnishmentPayTo"("criProviderID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblProviderGarnishment" g WHERE g."PayTo" = "criProviderID" RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
 -- ProviderRepository.TrustLineCaseNumberListing: the families and children that the provider has had schedules for,
 -- with the family's case number.
 CREATE OR REPLACE FUNCTION "ProviderCaseNumberHistory"("criProviderID" integer DEFAULT NULL)

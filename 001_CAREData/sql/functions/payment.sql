@@ -1373,6 +1373,83 @@ BEGIN
 END
 $$;
 
+-- The direct deposit file in the ACH (NACHA) layout, DirectDepositExportFormat 2: the deposits of
+-- spVoucherExport_DirectDeposit (which pays the vouchers), as 94-character records: the file header (1), one batch of
+-- credits (5, PPD) from the agency (its federal id number) through the paying bank account (its transit number), an
+-- entry (6) a deposit (22 checking, 32 savings: the provider's direct deposit account type), the batch control (8),
+-- the file control (9), and lines of nines up to a block of ten records. No deposit, no file.
+CREATE OR REPLACE FUNCTION "spVoucherExport_DirectDeposit_ACH"(
+    "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
+    "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
+    "criVoucherIDFrom" integer DEFAULT NULL, "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
+    "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL, "criScheduleID" integer DEFAULT NULL,
+    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderCategory" integer DEFAULT NULL, "criMethodOfPayment" integer DEFAULT NULL,
+    "criSpecialistID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
+    "criExportBankAccountID" text DEFAULT NULL, "criDueDate" timestamp DEFAULT NULL,
+    "criGLObjectCode" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL,
+    "criServiceDateTo" timestamp DEFAULT NULL, "crivoucherDateFrom" timestamp DEFAULT NULL,
+    "crivoucherDateTo" timestamp DEFAULT NULL, "criVoid" integer DEFAULT NULL, "criExport" integer DEFAULT NULL,
+    "criDirectDepositExport" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL,
+    "criPayFamily" integer DEFAULT NULL, "criFixedPayments" integer DEFAULT NULL,
+    "criBankAccountID" integer DEFAULT NULL, "criCheckNumberFrom" integer DEFAULT NULL,
+    "criCheckNumberTo" integer DEFAULT NULL, "criPrintedCheck" integer DEFAULT NULL,
+    "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL,
+    "criRptBankAccountID" integer DEFAULT NULL, "criRptCheckNumberStart" integer DEFAULT NULL, "criRptCheckDate" timestamp DEFAULT NULL,
+    "criRptPreviouslyPrinted" boolean DEFAULT NULL, "criProviderAddress" integer DEFAULT NULL, "criDuplicateRun" boolean DEFAULT NULL)
+RETURNS TABLE ("Record" text) LANGUAGE plpgsql AS $$
+DECLARE
+    d record;
+    entries text[] := '{}';
+    dfi text; rdfi text; company text; agency text; bank text; code text; payee integer;
+    hash bigint := 0; total bigint := 0; cents bigint; n integer; rec integer;
+BEGIN
+    SELECT left(lpad(regexp_replace(coalesce(b."TransitNumber", ''), '\D', '', 'g'), 9, '0'), 9), upper(coalesce(b."BankName", ''))
+    INTO dfi, bank FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID";
+    dfi := coalesce(dfi, repeat('0', 9));
+    SELECT rpad('1' || regexp_replace(coalesce(a."FederalIDNumber", ''), '\D', '', 'g'), 10), upper(a."AgencyName")
+    INTO company, agency FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1;
+    FOR d IN SELECT * FROM "spVoucherExport_DirectDeposit"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo",
+                 "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID",
+                 "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate",
+                 "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport",
+                 "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom",
+                 "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource", "criRptBankAccountID", "criRptCheckNumberStart",
+                 "criRptCheckDate", "criRptPreviouslyPrinted", "criProviderAddress", "criDuplicateRun") LOOP
+        SELECT p."ProviderID", CASE WHEN upper(t."DirectDepositAccountType") LIKE 'SAV%' THEN '32' ELSE '22' END INTO payee, code
+        FROM "tblAPLedger" l JOIN "tblCheck" k ON k."CheckID" = l."CheckID" JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"
+        LEFT JOIN "tlkpDirectDepositAccountType" t ON t."DirectDepositAccountTypeID" = p."DirectDepositAccountTypeID"
+        WHERE k."DirectDeposit" AND k."CheckNumber" = d."DepositNumber"::integer AND k."BankAccountID" IS NOT DISTINCT FROM nullif("criRptBankAccountID", 0)
+        ORDER BY k."CheckID" DESC LIMIT 1;
+        rdfi := lpad(regexp_replace(d."TransitNumber", '\D', '', 'g'), 9, '0');
+        cents := replace(d."Amount", '.', '')::bigint;
+        hash := hash + left(rdfi, 8)::bigint; total := total + cents;
+        entries := entries || ('6' || code || rdfi || rpad(left(d."AccountNumber", 17), 17) || lpad(cents::text, 10, '0')
+            || rpad(payee::text, 15) || rpad(left(upper(coalesce(d."Payee", '')), 22), 22) || '  0'
+            || left(dfi, 8) || lpad((cardinality(entries) + 1)::text, 7, '0'));
+    END LOOP;
+    n := cardinality(entries);
+    IF n = 0 THEN RETURN; END IF;
+    hash := hash % 10000000000;
+    "Record" := '101 ' || dfi || company || to_char(localtimestamp, 'YYMMDDHH24MI') || 'A094101' || rpad(left(coalesce(bank, ''), 23), 23)
+        || rpad(left(coalesce(agency, ''), 23), 23) || repeat(' ', 8);
+    RETURN NEXT;
+    "Record" := '5220' || rpad(left(coalesce(agency, ''), 16), 16) || repeat(' ', 20) || company || 'PPD' || 'PAYMENT   '
+        || to_char(coalesce("criRptCheckDate", localtimestamp), 'YYMMDD') || to_char(coalesce("criRptCheckDate", localtimestamp), 'YYMMDD')
+        || '   1' || left(dfi, 8) || '0000001';
+    RETURN NEXT;
+    FOREACH "Record" IN ARRAY entries LOOP RETURN NEXT; END LOOP;
+    "Record" := '8220' || lpad(n::text, 6, '0') || lpad(hash::text, 10, '0') || repeat('0', 12) || lpad(total::text, 12, '0') || company
+        || repeat(' ', 25) || left(dfi, 8) || '0000001';
+    RETURN NEXT;
+    rec := n + 4;
+    "Record" := '9000001' || lpad(ceil(rec / 10.0)::text, 6, '0') || lpad(n::text, 8, '0') || lpad(hash::text, 10, '0') || repeat('0', 12)
+        || lpad(total::text, 12, '0') || repeat(' ', 39);
+    RETURN NEXT;
+    FOR i IN 1 .. (10 - rec % 10) % 10 LOOP "Record" := repeat('9', 94); RETURN NEXT; END LOOP;
+END
+$$;
+
 -- The GEARS export: a line a payment (not void) the criteria select: the family's GEARS client, case, service month,
 -- amount and provider.
 CREATE OR REPLACE FUNCTION "spVoucherExport_GEARS"(
