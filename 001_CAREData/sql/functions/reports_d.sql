@@ -1072,6 +1072,69 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblChild" c ON c."ChildID" = x."ChildID"
 $$;
 
+-- The pre-voucher in the NorreZa layout (PreVoucherReportFormat 2): the rows of srptPreVoucher with the month of care
+-- (MM/YYYY) and whether the family is paid.
+CREATE OR REPLACE FUNCTION "srptPreVoucher4CsVelvora"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramID" integer, "ScheduleID" integer, "PayeeID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text,
+               "AttendanceMonth" text, "Total" numeric, "ProviderCount" bigint, "PayFamily" boolean)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProgramID", x."ScheduleID", x."PayeeID", x."ProviderName", x."ChildID", x."ChildName", to_char(x."StartDate", 'MM/YYYY'), x."Total",
+           x."ProviderCount", x."PayWho" = 'Family'
+    FROM "srptPreVoucher"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo",
+        "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+        "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
+        "criVoucherDate") x
+$$;
+
+-- The pre-voucher's detail summary in the DradeRen layout (PreVoucherReportFormat 4, report format 2): the rows of
+-- srptPreVoucher with the family's name and the month of care (MM/YYYY).
+CREATE OR REPLACE FUNCTION "srptPreVoucher_DradeRen"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
+    "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
+    "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
+    "criProgramGroupID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criProviderAPID" text DEFAULT NULL,
+    "criProviderTypeID" double precision DEFAULT 0, "criMethodOfPayment" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL,
+    "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL, "criUserID" double precision DEFAULT NULL,
+    "criPayFamily" double precision DEFAULT 2, "criFixedPayments" double precision DEFAULT 2, "criOnHold" double precision DEFAULT NULL,
+    "criSortBy" double precision DEFAULT 0, "criVoucherDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("ProgramName" text, "ChildID" integer, "ChildName" text, "FamilyID" integer, "FamilyName" text, "ControlNumber" text,
+               "Total" numeric, "ServiceMonth" text, "ProviderAPID" text, "ProviderID" integer, "ProviderName" text)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ProgramName", x."ChildID", x."ChildName", x."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", x."ControlNumber",
+           x."Total", to_char(x."StartDate", 'MM/YYYY'), x."ProviderAPID", x."ProviderID", x."ProviderName"
+    FROM "srptPreVoucher"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom", "criServiceDateTo",
+        "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
+        "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
+        "criVoucherDate") x
+    JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+$$;
+
+-- The payment entry's pre-voucher in the GARNEVIA layout (PreVoucherTSReportFormat 2): the user's own queued payments
+-- submitted between the dates, each with its submission date, the month it was submitted (paid) in and the month of
+-- care, and their number.
+CREATE OR REPLACE FUNCTION "srptPreVoucherTS_GARNEVIA"("criUserID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL)
+RETURNS TABLE ("BatchDate" timestamp, "PaymentMonth" text, "ProviderName" text, "ProviderAPID" text, "ChildName" text, "ProgramName" text,
+               "ServiceMonth" text, "PaymentAmount" numeric, "UserName" text, "RecordCount" bigint)
+LANGUAGE sql STABLE AS $$
+    SELECT q."QueueSubmissionDate", to_char(q."QueueSubmissionDate", 'MM/YYYY'), p."ProviderName", p."ProviderAPID",
+           c."LastName" || ', ' || c."FirstName", pr."ProgramName", to_char(q."StartDate", 'MM/YYYY'), q."Total",
+           u."FirstName" || ' ' || u."LastName", count(*) OVER ()
+    FROM "rptdQueue"(0, NULL, NULL, NULL, NULL, "criStartDate", "criStopDate", NULL, NULL, NULL, NULL, 0, 0, NULL, NULL, NULL,
+                     coalesce("criUserID", -1), 2, 2, NULL) q
+    JOIN "tblProvider" p ON p."ProviderID" = q."ProviderID"
+    JOIN "tblChild" c ON c."ChildID" = q."ChildID"
+    LEFT JOIN "tblProgram" pr ON pr."ProgramID" = q."ProgramID"
+    LEFT JOIN "tlkpUser" u ON u."UserID" = q."UserID"
+    ORDER BY q."QueueSubmissionDate", p."ProviderName", c."LastName", q."StartDate"
+$$;
+
 -- The agency's logo and the invoice signature (none when no image is stored).
 CREATE OR REPLACE FUNCTION "srptAgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
     SELECT i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID" LIMIT 1
