@@ -203,16 +203,18 @@ Public Class ReportsDTests
     End Sub
 
     ''' <summary>The pre-voucher layouts that an option picks: NorreZa (PreVoucherReportFormat 2), the DradeRen detail summary
-    ''' (4) and the payment entry's GARNEVIA layout (PreVoucherTSReportFormat 2), each printing the queued payment.</summary>
+    ''' (4) and the payment entry's GARNEVIA layout (PreVoucherTSReportFormat 2), each printing the queued payment; the
+    ''' nine data elements' TALREVAN layout (NineDataElementsFormat 2) with its children's hours and income.</summary>
     <Theory>
     <InlineData("PreVoucherReportFormat", "2", "DisplayReport", "DivisionID=0&ProviderID_Criteria={P}&PayFamily=2&fixedPayments=2&OnHold=2", "Provider {T}|Kid{T}, Kim|03/2026|300.0000")>
     <InlineData("PreVoucherReportFormat", "4", "DisplayReport", "DivisionID=0&ProviderID_Criteria={P}&PayFamily=2&fixedPayments=2&OnHold=2&ReportFormat=2", "Fam{T}, Pat|Kid{T}, Kim|Q{T}|03/2026|AP{T}|300.0000")>
     <InlineData("PreVoucherTSReportFormat", "2", "DisplayReport_ProviderPaymentEntry", "StartDate=04/01/2026&StopDate=04/30/2026", "04/2026|Provider {T}|AP{T}|Kid{T}, Kim|Program {T}|03/2026|300.0000")>
-    Public Sub J201_PreVoucherLayoutOfTheOption(optionName As String, value As String, action As String, criteria As String, texts As String)
+    <InlineData("NineDataElementsFormat", "2", "/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&Excludefrom9600=false", "Pat Fam{T}|Kim Kid{T}|8.0000|Wages {T}|2400.0000|Acme {T}|Provider {T}|50.0000")>
+    Public Sub J190_J201_LayoutOfTheOption(optionName As String, value As String, action As String, criteria As String, texts As String)
         Dim before = Sql($"SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = '{optionName}'")
         Sql($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{value}' WHERE ""OptionName"" = '{optionName}'")
         Try
-            AssertPdf(Report("/Reports/PreVoucherReport/" & action, criteria), texts)
+            AssertPdf(Report(If(action.StartsWith("/"), action, "/Reports/PreVoucherReport/" & action), criteria), texts)
         Finally
             Sql($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{before}' WHERE ""OptionName"" = '{optionName}'")
         End Try

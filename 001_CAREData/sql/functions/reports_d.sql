@@ -1349,15 +1349,17 @@ LANGUAGE sql STABLE AS $$
     WHERE f."FamilyID" = "criFamilyID"
 $$;
 
-CREATE OR REPLACE FUNCTION "srptNineDataElements_Birthday"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Birthday"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
 RETURNS TABLE ("ChildName" text, "BirthDate" timestamp) LANGUAGE sql STABLE AS $$
     SELECT c."FirstName" || ' ' || c."LastName", c."BirthDate" FROM "tblChild" c
     WHERE c."FamilyID" = "criFamilyID" AND (c."TermDate" IS NULL OR c."TermDate" >= coalesce("criEffectiveDate", now()))
+      AND NOT (coalesce("criExcludefrom9600", false) AND c."Exclude9600")
     ORDER BY c."BirthDate"
 $$;
 
--- The family's schedule lines in force on the date.
-CREATE OR REPLACE FUNCTION "rptdFamilyScheduleLines"(fam double precision, d timestamp)
+-- The family's schedule lines in force on the date (with excl, not those of children excluded from the 9600).
+CREATE OR REPLACE FUNCTION "rptdFamilyScheduleLines"(fam double precision, d timestamp, excl boolean DEFAULT false)
 RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ScheduleDetailID" integer, "Hours" numeric, "FullTimeRate" numeric,
                "PartTimeRate" numeric, "PaymentType" text, "PaymentTypeCode" text, "RateType" text, "Variable" boolean)
 LANGUAGE sql STABLE AS $$
@@ -1369,6 +1371,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = sd."RateTypeID"
     WHERE c."FamilyID" = fam AND sc."StartDate" <= coalesce(d, now()) AND coalesce(sc."StopDate", 'infinity') >= coalesce(d, now())
+      AND NOT (coalesce(excl, false) AND c."Exclude9600")
 $$;
 
 -- The hours of a schedule line on a weekday (DayID 1 Sunday to 7 Saturday).
@@ -1413,25 +1416,27 @@ RETURNS TABLE ("Working" boolean, "EducationTraining" boolean, "Other" boolean) 
       AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
 $$;
 
-CREATE OR REPLACE FUNCTION "srptNineDataElements_Provider"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Provider"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
 RETURNS TABLE ("ProviderName" text, "ProviderPhone" text, "ProviderCellPhone" text, "ProviderAddress" text, "ProviderCity" text,
                "ProviderState" text, "ProviderZipCode" text)
 LANGUAGE sql STABLE AS $$
     SELECT DISTINCT p."ProviderName", p."Phone", p."CellPhone", concat_ws(' ', p."Address1", p."Address2"), p."City", p."State", p."ZipCode"
-    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate", "criExcludefrom9600") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
     ORDER BY 1
 $$;
 
-CREATE OR REPLACE FUNCTION "srptNineDataElements_Rates"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL)
+CREATE OR REPLACE FUNCTION "srptNineDataElements_Rates"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
 RETURNS TABLE ("ChildName" text, "ProviderName" text, "PaymentType" text, "RateType" text, "FullTimeRate" numeric, "PartTimeRate" numeric)
 LANGUAGE sql STABLE AS $$
     SELECT x."ChildName", p."ProviderName", x."PaymentType", x."RateType", x."FullTimeRate", x."PartTimeRate"
-    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate", "criExcludefrom9600") x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
     ORDER BY 1, 2
 $$;
 
 CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
-    "criParentTypeID" integer DEFAULT 1)
+    "criParentTypeID" integer DEFAULT 1, "criExcludefrom9600" boolean DEFAULT false)
 RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
     SELECT e."CompanyName", concat_ws(' ', e."Address1", e."Address2"), e."City", e."State", e."ZipCode" FROM "tblFamilyEmployment" e
     WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
@@ -1442,9 +1447,64 @@ RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode"
       AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
 $$;
 
+-- Nine data elements in the TALREVAN layout (NineDataElementsFormat 2), whose sub-reports also take criExcludefrom9600
+-- (true: children excluded from the 9600 are left out): the family of srptNineDataElements with its fees (its last
+-- income record's, FamilyIncomeFeeHistory_Detail), each parent's need statuses by kind (FamilyMemberID 1 the primary
+-- parent, 2 the secondary), and the agency's name and address for the footer.
+CREATE OR REPLACE FUNCTION "srptNineDataElements_TALREVAN"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
+RETURNS TABLE ("PrimaryParent" text, "SecondaryParent" text, "PrimaryHomePhone" text, "SecondaryHomePhone" text, "PrimaryCellPhone" text,
+               "SecondaryCellPhone" text, "Address" text, "City" text, "State" text, "ZipCode" text, "FamilySize" integer, "FamilyIncome" numeric,
+               "FullTimeFee" numeric, "PartTimeFee" numeric, "WorkingPrimary" boolean, "EducationTrainingPrimary" boolean, "JobSearchPrimary" boolean,
+               "IncapacitationPrimary" boolean, "OtherPrimary" boolean, "WorkingSecondary" boolean, "EducationTrainingSecondary" boolean,
+               "JobSearchSecondary" boolean, "IncapacitationSecondary" boolean, "OtherSecondary" boolean, "AgencyName" text, "FooterText" text)
+LANGUAGE sql STABLE AS $$
+    WITH n AS (SELECT CASE WHEN x."FamilyMemberID" = 2 THEN 2 ELSE 1 END AS parent,
+                      CASE WHEN s."NeedStatus" ~* 'search|seek' THEN 'J' WHEN s."NeedStatus" ~* 'incapaci|disab' THEN 'I'
+                           WHEN s."NeedStatus" ~* 'work|employ' THEN 'W' WHEN s."NeedStatus" ~* 'educat|train|school' THEN 'E' ELSE 'O' END AS kind
+               FROM "tlnkFamilyNeedStatus" x JOIN "tlkpNeedStatus" s ON s."NeedStatusID" = x."NeedStatusID"
+               WHERE x."FamilyID" = "criFamilyID" AND coalesce(x."StartDate", '-infinity') <= coalesce("criEffectiveDate", now())
+                 AND coalesce(x."StopDate", 'infinity') >= coalesce("criEffectiveDate", now()))
+    SELECT d.*, h."FullTimeFee", h."PartTimeFee",
+           EXISTS (SELECT 1 FROM n WHERE parent = 1 AND kind = 'W'), EXISTS (SELECT 1 FROM n WHERE parent = 1 AND kind = 'E'),
+           EXISTS (SELECT 1 FROM n WHERE parent = 1 AND kind = 'J'), EXISTS (SELECT 1 FROM n WHERE parent = 1 AND kind = 'I'),
+           EXISTS (SELECT 1 FROM n WHERE parent = 1 AND kind = 'O'), EXISTS (SELECT 1 FROM n WHERE parent = 2 AND kind = 'W'),
+           EXISTS (SELECT 1 FROM n WHERE parent = 2 AND kind = 'E'), EXISTS (SELECT 1 FROM n WHERE parent = 2 AND kind = 'J'),
+           EXISTS (SELECT 1 FROM n WHERE parent = 2 AND kind = 'I'), EXISTS (SELECT 1 FROM n WHERE parent = 2 AND kind = 'O'),
+           a."AgencyName", concat_ws(', ', a."Address1", a."City", concat_ws(' ', a."State", a."ZipCode"), a."Phone")
+    FROM "srptNineDataElements"("criFamilyID", "criEffectiveDate") d
+    LEFT JOIN LATERAL (SELECT * FROM "FamilyIncomeFeeHistory_Detail"("criFamilyID"::integer, "criEffectiveDate") LIMIT 1) h ON true
+    LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
+$$;
+
+-- Its children's hours: each child's schedule lines in force by payment type, with the hours of each weekday.
+CREATE OR REPLACE FUNCTION "srptNineDataElements_TALREVAN_Child"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
+RETURNS TABLE ("ChildName" text, "PaymentType" text, "Variable" boolean, "Sunday" numeric, "Monday" numeric, "Tuesday" numeric,
+               "Wednesday" numeric, "Thursday" numeric, "Friday" numeric, "Saturday" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT x."ChildName", x."PaymentType", bool_or(x."Variable"), sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 1)),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 2)), sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 3)),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 4)), sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 5)),
+           sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 6)), sum("rptdDayHours"(x."ScheduleDetailID", x."Hours", 7))
+    FROM "rptdFamilyScheduleLines"("criFamilyID", "criEffectiveDate", "criExcludefrom9600") x
+    GROUP BY x."ChildID", x."ChildName", x."PaymentType"
+    ORDER BY x."ChildName", x."PaymentType"
+$$;
+
+-- Its income: each income of the family's last income record on the date, with its source and family member.
+CREATE OR REPLACE FUNCTION "srptNineDataElements_TALREVAN_Income"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
+    "criExcludefrom9600" boolean DEFAULT false)
+RETURNS TABLE ("IncomeSource" text, "FamilyMemberName" text, "IncomeAmount" numeric) LANGUAGE sql STABLE AS $$
+    SELECT s."IncomeSource", i."FamilyMemberName", i."IncomeAmount"
+    FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
+    WHERE i."IncomeFeeID" = (SELECT h."ID" FROM "FamilyIncomeFeeHistory_Detail"("criFamilyID"::integer, "criEffectiveDate") h LIMIT 1)
+    ORDER BY i."FamilyMemberID", s."IncomeSource"
+$$;
+
 -- The parent's working hours: each line of each employment's last schedule on the date, with its days.
 CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0,
-    "criEffectiveDate" timestamp DEFAULT NULL, "criParentTypeID" integer DEFAULT 1)
+    "criEffectiveDate" timestamp DEFAULT NULL, "criParentTypeID" integer DEFAULT 1, "criExcludefrom9600" boolean DEFAULT false)
 RETURNS TABLE ("StartDate" timestamp, "StopDate" timestamp, "Variable" boolean, "Sunday" boolean, "Monday" boolean, "Tuesday" boolean,
                "Wednesday" boolean, "Thursday" boolean, "Friday" boolean, "Saturday" boolean)
 LANGUAGE sql STABLE AS $$
