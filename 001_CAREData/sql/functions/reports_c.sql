@@ -1932,7 +1932,7 @@ BEGIN
         'srptFamilyNOA_TALREVAN_ST113', 'srptFamilyNOA_TALREVAN_ST112', 'srptFamilyNOA_TALREVAN_ST111', 'srptFamilyNOA_TALREVAN_ST114',
         'srptFamilyNOA_ELRATIA_ST116_Spanish', 'srptFamilyNOA_ELRATIA_ST116', 'srptFamilyNOA_ELRATIA_ST109', 'srptFamilyNOA_ELRATIA_ST115',
         'srptFamilyNOA_ELRATIA_ST110', 'srptFamilyNOA_ELRATIA_ST113', 'srptFamilyNOA_ELRATIA_ST112', 'srptFamilyNOA_ELRATIA_ST111', 'srptFamilyNOA_ELRATIA_ST114',
-        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
+        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_RivDALLAFEN', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
         'srptFamilyNOA_DALLAFEN_Default_ST113', 'srptFamilyNOA_ST112', 'srptFamilyNOA_DALLAFEN_Default_ST111', 'srptFamilyNOA_VALSATRO_ST112',
         'srptFamilyNOA_ELRATIA_ST106', 'srptFamilyNOA_VALSATRO_ST106', 'srptFamilyNOA_TALREVAN_ST106',
         'srptFamilyNOA_ZALDEMEX_Default', 'srptFamilyNOA_DefaultOriginal'] LOOP
@@ -1940,6 +1940,17 @@ BEGIN
             $f$ SELECT * FROM "rptcFamilyNOA"(%L, "criNOAID") $f$', n, CASE WHEN n LIKE '%ST106' THEN ', "criSpanish" boolean DEFAULT false' ELSE '' END, n);
     END LOOP;
 END
+$$;
+
+-- The bulk notices' standard DALLAFEN layouts of a change (ST114), denial (ST111), termination (ST113) and payment change
+-- (ST115) all read srptFamilyNOA_ST111: the notice with what its action forms saved for those layouts, in that order,
+-- so that the layout the bulk report prints last (its last checked action) has its own values.
+CREATE OR REPLACE FUNCTION "srptFamilyNOA_ST111"("criNOAID" integer DEFAULT 0) RETURNS SETOF "rptcFamilyNOARow" LANGUAGE sql STABLE AS $$
+    SELECT (jsonb_populate_record(r, coalesce((SELECT jsonb_strip_nulls(to_jsonb(x) - 'FamilyNOAID') FROM "tlnkFamilyNOA_DALLAFEN_Default_ST114" x WHERE x."FamilyNOAID" = "criNOAID"), '{}')
+        || coalesce((SELECT jsonb_strip_nulls(to_jsonb(x) - 'FamilyNOAID') FROM "tlnkFamilyNOA_DALLAFEN_Default_ST111" x WHERE x."FamilyNOAID" = "criNOAID"), '{}')
+        || coalesce((SELECT jsonb_strip_nulls(to_jsonb(x) - 'FamilyNOAID') FROM "tlnkFamilyNOA_DALLAFEN_Default_ST113" x WHERE x."FamilyNOAID" = "criNOAID"), '{}')
+        || coalesce((SELECT jsonb_strip_nulls(to_jsonb(x) - 'FamilyNOAID') FROM "tlnkFamilyNOA_DALLAFEN_Default_ST115" x WHERE x."FamilyNOAID" = "criNOAID"), '{}'))).*
+    FROM "rptcFamilyNOA"('srptFamilyNOA_ST111', "criNOAID") r
 $$;
 
 -- The county office of education layout (MIRATIX) marks its boxes with an X.
