@@ -550,3 +550,6 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
 -- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');
+-- procs (issue 28 case 9, spCalc_MOT): the MOT calculation switch that the family fee projection reads (off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'EnableMOTCalculation', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'EnableMOTCalculation');

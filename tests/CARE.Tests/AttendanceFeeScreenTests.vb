@@ -184,6 +184,26 @@ Public Class AttendanceFeeScreenTests
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
     End Sub
+    ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
+    ''' which calculates the family's fees (84.00 in March) into the fee results as the fee entry's calculation does.</summary>
+    <Fact>
+    Public Sub J084_ProjectionWithTheMOTCalculationCalculatesTheFees()
+        Dim d As New AttendanceFeeData
+        Dim options = {"Enable9600FamilyFeeProjection", "EnableMOTCalculation"}
+        Dim before = options.Select(Function(o) AttendanceFeeData.Scalar("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = @p0", o)).ToArray()
+        For Each o In options
+            AttendanceFeeData.Execute("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = @p0; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES (@p0, '1')", o)
+        Next
+        Try
+            Site.GetPage($"/CaseManagement/Family/FamilyFeeProjectionResult?FamilyID={d.FamilyID}&EffectiveDate=03/01/2025&CalledByNOA=0")
+        Finally
+            For i = 0 To 1
+                AttendanceFeeData.Execute("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = @p0", options(i))
+                If before(i) IsNot Nothing Then AttendanceFeeData.Execute("INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES (@p0, @p1)", options(i), before(i))
+            Next
+        End Try
+        Assert.Equal(84D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0 AND ""StartDate"" < '2025-04-01'", d.FamilyID)))
+    End Sub
 End Class
 
 ''' <summary>The calculations the attendance and fee screens rest on, run through the procedures as the repositories call them.</summary>

@@ -162,6 +162,18 @@ RETURNS integer LANGUAGE sql AS $$
         "criUseAttendance" => "criUseAttendance" <> 0, "criIncludeAttendance" => "criIncludeAttendance")
 $$;
 
+-- The MOT calculation (option EnableMOTCalculation 1, FamilyFeeEntryRepository.Calculate_MOT): spCalc's calculation with
+-- the same criteria, but no previously-billed criterion (all fees, billed before or not).
+CREATE OR REPLACE FUNCTION "spCalc_MOT"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
+    "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
+    "criStopDate" timestamp DEFAULT NULL, "criOption" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
+    "criUseAttendance" boolean DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criDivisionID" => "criDivisionID",
+        "criProgramID" => "criProgramID", "criSpecialistID" => "criSpecialistID", "criStartDate" => "criStartDate", "criStopDate" => "criStopDate",
+        "criUserID" => "criUserID", "criProviderID" => "criProviderID", "criUseAttendance" => "criUseAttendance", "criPreviouslyBilled" => 2::smallint)
+$$;
+
 -- The schedules the list view selects (paying the family or starting nowhere, for its checks).
 CREATE OR REPLACE FUNCTION "ppSchedules"(div integer, d1 timestamp, d2 timestamp, child integer, prov integer, prog integer, spec integer)
 RETURNS SETOF "tblSchedule" LANGUAGE sql STABLE AS $$
