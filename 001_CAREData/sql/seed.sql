@@ -553,3 +553,6 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 -- Issue 27 case 9: the schedule's age-bracket notification option (ScheduleRepository.CheckAgeBracket; 0: off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'ScheduleAgeBracket', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'ScheduleAgeBracket');
+-- procs (issue 28 case 9, spCalc_MOT): the MOT calculation switch that the family fee projection reads (off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'EnableMOTCalculation', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'EnableMOTCalculation');
