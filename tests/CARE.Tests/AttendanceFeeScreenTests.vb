@@ -71,7 +71,7 @@ Public Class AttendanceFeeScreenTests
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim history = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("105", Value(history, "total"))
-        Dim deleteForm = Regex.Match(history, "<form method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
+        Dim deleteForm = Regex.Match(history, "<form (?:data-call )?method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""success"":true", Site.Post(deleteForm.Groups(1).Value, FormFields(deleteForm.Value)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID))
     End Sub
@@ -170,7 +170,7 @@ Public Class AttendanceFeeScreenTests
         Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
         Dim summary = Site.GetPage(search)
         Assert.Equal("84", Value(summary, "balance"))
-        Dim voidForm = Regex.Match(summary, "<form method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Dim voidForm = Regex.Match(summary, "<form (?:data-call )?method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
         Assert.Equal("0", Value(Site.GetPage(search), "balance"))
         Assert.Equal(0D, d.Balance())
