@@ -461,6 +461,10 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamilyServiceNeed"" WHERE ""FamilyServiceNeedID"" = " & needID & " AND ""School"" AND NOT ""Employment""")))
         Site.Post("/CaseManagement/FamilyServiceNeed/Delete/" & needID & "?parentId=" & id)
         Assert.DoesNotContain(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+        ' A need without a name that has a contact is listed (its contact's need name comes back '', not null).
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "Employment", "1", "FamilyMemberID", "1",
+                  "ServiceStartDate", "02/01/2026", "Name", "", "ContactRowCount", "1", "ContactName1", "Boss Cy", "ContactTypeID1", "1", "PhoneNumber1", "5551112222")
+        Assert.Contains("<td>2/1/2026</td>", Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
     End Sub
 
     ''' <summary>Adds an employment or a school to a new family through its Create form; its ID.</summary>

@@ -450,11 +450,12 @@ RETURNS integer LANGUAGE sql STABLE AS $$
 $$;
 
 -- The contacts of a family's service needs (FamilyServiceNeedController), each with its communication type and the
--- name of the need it belongs to.
+-- name of the need it belongs to ('' where there is none: the result type holds neither as null, and a null one made
+-- the whole needs tab answer 'No records.').
 CREATE OR REPLACE FUNCTION "FamilyServiceNeed_lstContacts"("criFamilyID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "ContactName" text, "PhoneNumber" text, "Extension" text, "CommType" text, "Description" text)
 LANGUAGE sql STABLE AS $$
-    SELECT c."FamilyServiceNeedContactsID", c."ContactName", c."PhoneNumber", c."Extension", t."CommType", n."Name"
+    SELECT c."FamilyServiceNeedContactsID", c."ContactName", c."PhoneNumber", c."Extension", coalesce(t."CommType", ''), coalesce(n."Name", '')
     FROM "tlnkFamilyServiceNeedContacts" c
     JOIN "tblFamilyServiceNeed" n ON n."FamilyServiceNeedID" = c."FamilyServiceNeedID"
     LEFT JOIN "tlkpCommunicationType" t ON t."CommTypeID" = c."CommTypeID"
