@@ -185,6 +185,51 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
+    ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
+    ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
+    <Fact>
+    Public Sub DashboardSearchOffersItsOptionsAndFindsBeyondTheUsersOwnFamilies()
+        Dim name = "Dash" & TestData.UniqueText(), id = AddFamily(name)
+        Dim search = Function(limit As String) Site.Post("/CaseManagement/Home/families", "search", "true", "FamilySearchQuery", name, "FamilyFilter_LimitToUser", limit,
+                                                          "FamilyFilter_FamilyName", "true,false", "FamilyFilter_TermShow", "2")
+        Dim limited = search("true,false")
+        Assert.Contains("name=""FamilyFilter_LimitToUser"" type=""checkbox""", limited)
+        Assert.Contains("<select name=""FamilyFilter_TermShow"">", limited)
+        Assert.DoesNotContain("<td>" & id & "</td>", limited)
+        Try
+            Dim found = search("false")
+            Assert.Contains("<td>" & id & "</td>", found)
+            Assert.DoesNotContain("checked=""checked"" id=""FamilyFilter_LimitToUser""", found)
+        Finally
+            search("true,false")
+        End Try
+    End Sub
+
+    ''' <summary>J035/J034: a notice's page offers its schedules (by the notice's type) and the action form of each action it is
+    ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
+    <Fact>
+    Public Sub NoticePageOffersItsSchedulesActionFormsAndReferrals()
+        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (2, 'Subsidy notice') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Ref" & TestData.UniqueText()), format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'").ToString()
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
+        Try
+            Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
+                      "NOAText", "Referral", "FamilyNOATypeID", "2", "Referral", "true", "InitialApproval", "true")
+            Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+            Dim links = Regex.Matches(Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & noa), "href=""(/CaseManagement/FamilyNOA[^""]*)""").Cast(Of Match)().
+                Select(Function(m) Net.WebUtility.HtmlDecode(m.Groups(1).Value)).ToList()
+            Assert.Contains("name=""FamilyNOAID""", Site.GetPage(links.Single(Function(l) l.Contains("/ScheduleSelector/") AndAlso l.Contains("NOATypeID=2"))))
+            Assert.Contains("name=""TrustlineRegistered""", Site.GetPage(links.Single(Function(l) l.Contains("selectedAction=InitialApproval&DALLAFENFormatID=8"))))
+            Dim referral = Site.GetPage(links.Single(Function(l) l.Contains("selectedNOATypeID=2&selectedAction=Referral")))
+            Dim add = Regex.Match(referral, "href=""(/CaseManagement/FamilyNOA_DALLAFEN_TALREVAN_ST109/Add\?parentId=" & noa & ")""").Groups(1).Value
+            Assert.Contains("name=""Providername""", Site.GetPage(add))
+            Site.Post(add.Replace("/Add", "/Create"), "FamilyNOAID", noa.ToString(), "Providername", "Vacant Care", "DueDate", "04/01/2026", "Contactname", "Pat", "Phonenumber", "(555) 123-4567")
+            Assert.Contains("<td>5551234567</td>", Site.GetPage(links.Single(Function(l) l.Contains("TALREVAN_ST109/List?parentId=" & noa))))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format & "' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
+        End Try
+    End Sub
+
     ''' <summary>A notice's children and schedules picked in its selectors are kept on it, and its required and ST1-10A documents; its
     ''' request for documentation leaves a reminder and a case note naming them; a VALSATRO ST112 form keeps each child's
     ''' days and hours of care; the hours text copies the child's schedule memo; templates of its type and action are offered.</summary>
@@ -315,9 +360,11 @@ Public Class FamilyScreenTests
              VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 0, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 0, 1, false)")
         Assert.Contains(">" & invoice & "<", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/Add?parentId=" & id))
 
-        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
+        Dim queued = Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",
                   "EffectiveDate", "03/01/2026", "Description", "Test plan", "TotalAmount", "$100.00", "NumberOfPayments", "3", "InvoiceIDs", invoice.ToString())
         Dim queueID = CInt(Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id))
+        ' The queued plan's page offers its Post.
+        Assert.Contains("action=""/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID & """", queued)
         Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
         Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID)
 
@@ -450,6 +497,10 @@ Public Class FamilyScreenTests
         Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
         Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
         Dim contactID = Sql("SELECT ""FamilyServiceNeedContactsID"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
+        ' The need's form offers each contact's change and deletion.
+        Dim edit = Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id)
+        Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/UpdateDetail""", edit)
+        Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/DeleteDetail/" & contactID & """", edit)
         Site.Post("/CaseManagement/FamilyServiceNeedContacts/UpdateDetail", "id", contactID, "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
         Assert.Equal("Boss Bill 12", Sql("SELECT ""ContactName"" || ' ' || ""Extension"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedContactsID"" = " & contactID))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyServiceNeedContacts/DeleteDetail?id=" & contactID))
@@ -608,7 +659,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain("April stub", Site.GetPage("/CaseManagement/Family/Documents/" & id))
     End Sub
 
-    ''' <summary>The E-List import: a tab-separated file of a family (F), its income (I), eligibility (E) and need (N) lines
+    ''' <summary>The E-List import: a tab-separated file of a family (F), its income (I), eligibility (E), need (N) and child (C) lines
     ''' makes the family in the chosen division, with its codes turned into the lookups' rows.</summary>
     <Fact>
     Public Sub EListImportAddsTheFamilyWithItsIncomeEligibilityAndNeed()
@@ -620,7 +671,8 @@ Public Class FamilyScreenTests
         Dim lastName = "EL" & TestData.UniqueText()
         Dim family = {"F", "1", "1 Main St", "Ella", lastName, "", "02/03/1990"}.Concat(Enumerable.Repeat("", 18)).Concat({"False", "False", "True", "", "True", "", "False", "", "", "CASE1"}).Concat(Enumerable.Repeat("", 11))
         Dim file = String.Join(vbCrLf, {String.Join(vbTab, family), "I" & vbTab & "1" & vbTab & "01/01/2026" & vbTab & "3" & vbTab & "2500" & vbTab & code & vbTab & "2500",
-                                        "E" & vbTab & "1" & vbTab & code, "N" & vbTab & "1" & vbTab & "A" & vbTab & code}) & vbCrLf
+                                        "E" & vbTab & "1" & vbTab & code, "N" & vbTab & "1" & vbTab & "A" & vbTab & code,
+                                        "C" & vbTab & "1" & vbTab & vbTab & "Cody" & vbTab & lastName & vbTab & "05/06/2021" & vbTab & "False" & vbTab & vbTab & "True" & vbTab & "False" & vbTab & "False" & vbTab & "False" & vbTab & vbTab & vbTab}) & vbCrLf
         Dim page = PostFile("/CaseManagement/UpdateImportEListRecord", "FileLocation", file, "DivisionID", "1")
         Dim id = CInt(Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = '" & lastName & "'"))
         Assert.Contains("/CaseManagement/Family/Show/" & id & """>Ella " & lastName & "</a>", page)
@@ -628,6 +680,7 @@ Public Class FamilyScreenTests
         Assert.Equal("3 2500.0000 E-List wages", Sql("SELECT concat_ws(' ', h.""Size"", i.""IncomeAmount"", s.""IncomeSource"") FROM ""tblFamilyIncomeFeeHistory"" h JOIN ""tlnkFamilyIncome"" i USING (""IncomeFeeID"") JOIN ""tlkpIncomeSource"" s USING (""IncomeSourceID"") WHERE h.""FamilyID"" = " & id))
         Assert.Equal("E-List eligibility", Sql("SELECT ""Eligibility"" FROM ""tlnkFamilyEligibility"" JOIN ""tlkpEligibility"" USING (""EligibilityID"") WHERE ""FamilyID"" = " & id))
         Assert.Equal("E-List need 1", Sql("SELECT ""NeedStatus"" || ' ' || ""FamilyMemberID"" FROM ""tlnkFamilyNeedStatus"" JOIN ""tlkpNeedStatus"" USING (""NeedStatusID"") WHERE ""FamilyID"" = " & id))
+        Assert.Equal("Cody 2021-05-06 True", Sql("SELECT concat_ws(' ', ""FirstName"", ""BirthDate""::date, initcap(""FosterChild""::text)) FROM ""tblChild"" WHERE ""FamilyID"" = " & id))
     End Sub
 
     ''' <summary>The CARE records import: a provider (HP1, its type by code) and a schedule for a child of this system
