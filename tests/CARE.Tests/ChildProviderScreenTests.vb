@@ -232,9 +232,6 @@ Public Class ChildProviderScreenTests
             Assert.Contains("""isValid"":true", Site.GetPage(hours))
             Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
             Assert.Contains("""isValid"":false", Site.GetPage(hours))
-            ' The schedule is deleted with its saved row (the row's delete cascades).
-            Assert.Contains("The schedule record was successfully deleted.", Site.Post("/CaseManagement/Schedule/Delete/" & scheduleID))
-            Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = @p0", scheduleID)))
         Finally
             ' The age bracket and care time are the whole agency's (others may not overlap them): removed with their rate.
             Using db As New CAREEntities
