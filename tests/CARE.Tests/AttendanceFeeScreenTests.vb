@@ -74,7 +74,7 @@ Public Class AttendanceFeeScreenTests
             Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
             Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
             Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
-            Dim submit = Regex.Match(grid, "<form id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
+            Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
             Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
         Next
         Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
@@ -87,7 +87,7 @@ Public Class AttendanceFeeScreenTests
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim history = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("105", Value(history, "total"))
-        Dim deleteForm = Regex.Match(history, "<form method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
+        Dim deleteForm = Regex.Match(history, "<form[^>]* method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""success"":true", Site.Post(deleteForm.Groups(1).Value, FormFields(deleteForm.Value)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID))
     End Sub
@@ -187,7 +187,7 @@ Public Class AttendanceFeeScreenTests
         Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
         Dim summary = Site.GetPage(search)
         Assert.Equal("84", Value(summary, "balance"))
-        Dim voidForm = Regex.Match(summary, "<form method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Dim voidForm = Regex.Match(summary, "<form[^>]* method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
         Assert.Equal("0", Value(Site.GetPage(search), "balance"))
         Assert.Equal(0D, d.Balance())

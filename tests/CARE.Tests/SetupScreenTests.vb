@@ -135,9 +135,9 @@ Public Class SetupScreenTests
         ' VendorTypeValidator adds its rules to the list that its base validator starts.
         Dim refused = Site.Post("/Setup/VendorType/Create", "Name", "", "Code", "C1", "GLNumber", "")
         Assert.Contains("<h2>Add Vendor Type</h2>", refused)
-        Assert.Contains("You must enter a name.", refused)
-        Assert.Contains("You must enter a GL Number.", refused)
-        Assert.DoesNotContain("You must enter a code.", refused)
+        Assert.Contains("<li>You must enter a name.</li>", refused)
+        Assert.Contains("<li>You must enter a GL Number.</li>", refused)
+        Assert.DoesNotContain("<li>You must enter a code.</li>", refused)
     End Sub
 
     <Fact>
