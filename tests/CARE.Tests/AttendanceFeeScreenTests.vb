@@ -74,7 +74,7 @@ Public Class AttendanceFeeScreenTests
             Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
             Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
             Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
-            Dim submit = Regex.Match(grid, "<form id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
+            Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
             Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
         Next
         Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
