@@ -73,6 +73,9 @@ Public Class ReportsATests
     <Fact>
     Public Sub J094_ACF700_AndItsDateChecks()
         AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "Children served")
+        ' The dates and the division posted select the payments: none in 2019, none in a division that has none.
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2019", "StopDate", "12/31/2019"), "There is no data for the criteria you entered for this report.")
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "99", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "There is no data for the criteria you entered for this report.")
         Assert.Contains("You must enter a start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StopDate", "12/31/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
     End Sub
@@ -184,8 +187,10 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J111_AuditLog()
-        AssertPdf(Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026"),
-                  "Changed " & T)
+        Dim file = Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026")
+        AssertPdf(file, "Changed " & T)
+        ' The provider's one entry (of no item) is counted.
+        Assert.Matches("\(1\) Tj ET\s+BT [^(]*\(Total Items:\) Tj", file)
     End Sub
 
     <Fact>

@@ -88,8 +88,6 @@ Public Class ReportsBTests
     <InlineData("FamilyContactStatusReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&GroupBy=1&ReferralDateFrom=1/1/2026&ReferralDateTo=12/31/2026", "Pat Fam{T}|Sam Spec{T}|9")>
     <InlineData("FamilyContactStatusReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&GroupBy=1&ReferralDateFrom=1/1/2026&ReferralDateTo=12/31/2026&Summary=true", "Sam Spec{T}|Total Referrals|1")>
     <InlineData("CheckRegisterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1&PrintDetail=true", "Payee {T}|Kim Kid{T}|1234.5600")>
-    <InlineData("CD9608BReport/DetailReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026", "Kim Kid{T}|Transferred|Estimated savings")>
-    <InlineData("CD9608Report/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026&ExceptionalNeeds=2&ReportFormat=4&Language=0&NumberOfCopies=1", "Pat Fam{T}|2 Oak St")>
     <InlineData("ChildCareServiceAgreementReport/DisplayReport", "", "Template Only|Child Care Agency")>
     <InlineData("ContractingDataFormReport/DisplayReport", "ChildIDList={Kid}&ProviderID=0&CalledFrom=1&Blank=false", "Fam{T}, Pat|Town{T}")>
     <InlineData("CDD801BReport/DisplayReport", "FamilyID={Fam}&Month=2&Year=2026&UseCDD801AHeader=false&PopulateProviderPaymentData=true", "Kid{T}|Kim|160.00|1234.5600|P{T}")>
@@ -113,6 +111,24 @@ Public Class ReportsBTests
                           "FamilyCorrespondenceReport/Criteria/" & Fam, "FamilyCountReport", "FamilyFeeActivityStatementReport", "FamilyFeeHistoryReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
+    End Sub
+
+    <Fact>
+    Public Sub J121_J122_CD9608ListsOnlyElevenAndTwelveYearOldChildren()
+        Own()
+        Const detail = "/Reports/CD9608BReport/DetailReport"
+        Const period = "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026"
+        ' Kim, four years old, is not on the forms of eleven- and twelve-year-olds; at twelve she is.
+        Assert.DoesNotContain("Kim Kid" & T, Report(detail, period))
+        Sql("UPDATE ""tblChild"" SET ""BirthDate"" = '2014-06-01' WHERE ""ChildID"" = " & Kid)
+        AssertPdf(Report(detail, period), "Kim Kid{T}|Transferred|Estimated savings")
+        AssertPdf(Report("/Reports/CD9608Report/DisplayReport", period & "&ExceptionalNeeds=2&ReportFormat=4&Language=0&NumberOfCopies=1"), "Pat Fam{T}|2 Oak St")
+    End Sub
+
+    <Fact>
+    Public Sub J133_CompliancePrintsTheFamilysID()
+        Dim file = Report("/Reports/ComplianceReport/DisplayReport", "DivisionID=1&SpecialistID=0&ComplianceType=1&ComplianceTaskID=0&CompletedStatus=2&SortBy=1")
+        Assert.Matches("\(Pat Fam" & T & "\) Tj ET\s+BT [^(]*\(Family ID:\) Tj ET\s+BT [^(]*\(" & Fam & "\) Tj", file)
     End Sub
 
     <Fact>
@@ -237,7 +253,7 @@ Public Class ReportsBTests
     <Fact>
     Public Sub CD9608SummaryCountsTransfersAndSavings()
         Own()
-        Sql("UPDATE ""tblChild"" SET ""CD9608OnFile"" = true, ""CD9608Transfer"" = 1, ""CD9608EstimatedMonthlySavings"" = 321.5 WHERE ""ChildID"" = " & Kid)
+        Sql("UPDATE ""tblChild"" SET ""CD9608OnFile"" = true, ""CD9608Transfer"" = 1, ""CD9608EstimatedMonthlySavings"" = 321.5, ""BirthDate"" = '2014-06-01' WHERE ""ChildID"" = " & Kid)
         ' The family alone in a division of its own: served 1, transferred 1, remaining 0, the transfer's savings.
         Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
                            "SELECT max(""DivisionID"") + 1, 'D', 'Division " & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""")

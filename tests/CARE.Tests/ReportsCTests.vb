@@ -231,6 +231,15 @@ Public Class ReportsCTests
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
     <Fact>
+    Public Sub J164_FamilyWithoutIncomeHistoryUnderTheFormsEmptySizeAndIncome()
+        Sql("DELETE FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" IN (SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam & "); " &
+            "DELETE FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam)
+        Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", "2", "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+                          "FamilyTermShow", "2", "ChildTermShow", "2", "SizeFrom", "", "SizeTo", "", "IncomeTotalFrom", "", "IncomeTotalTo", "")
+        AssertPdf(file, "Pat Fam" & T)
+    End Sub
+
+    <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
         Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",

@@ -518,7 +518,7 @@ CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerDay"("criScheduleID"
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
-    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."Hours" > "criMaxHours"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "sfrmSchedule_ValidateMaxHoursPerDay"."PaymentTypeCode" AND t."Hours" > "criMaxHours"
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerWeek"("criScheduleID" integer DEFAULT NULL, "criMaxHours" numeric DEFAULT NULL,
@@ -526,7 +526,7 @@ CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerWeek"("criScheduleID
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
-    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "sfrmSchedule_ValidateMaxHoursPerWeek"."PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
 $$;
 
 -- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's

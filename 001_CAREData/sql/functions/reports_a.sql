@@ -339,8 +339,8 @@ LANGUAGE sql STABLE AS $$
                          AND a."AttendanceDate" BETWEEN x."StartDate" AND x."StopDate") hrs
                FROM "rptaPayments"(1) x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
                LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID"
-               WHERE NOT x."Void" AND x."StartDate" <= "StopDate" AND x."StopDate" >= "StartDate"
-                 AND (coalesce("DivisionID", 0) = 0 OR x."DivisionID" = "DivisionID"))
+               WHERE NOT x."Void" AND x."StartDate" <= "srptACF700"."StopDate" AND x."StopDate" >= "srptACF700"."StartDate"
+                 AND (coalesce("srptACF700"."DivisionID", 0) = 0 OR x."DivisionID" = "srptACF700"."DivisionID"))
     SELECT a."AgencyName", a."Address1", concat(a."City", ', ', a."State", ' ', a."ZipCode"), a."Contact", a."Phone", a."Extension",
            'Children served'::text, count(DISTINCT l."FamilyID"),
            round(count(DISTINCT l."ChildID")::numeric / nullif(count(DISTINCT l."FamilyID"), 0), 2),
@@ -764,7 +764,8 @@ LANGUAGE sql STABLE AS $$
     GROUP BY x."TimeSheetStatus" ORDER BY 1
 $$;
 
--- The audit log entries in the period that the criteria select (the user's division with UserDivisionID).
+-- The audit log entries in the period that the criteria select (the user's division with UserDivisionID). An entry of no
+-- item (ID 0) has an empty item, which the layout's "Total Items" counts as it counts each item listed.
 CREATE OR REPLACE FUNCTION "srptAuditLog"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criAuditLogCategoryID" integer DEFAULT NULL, "criAuditLogItemID" integer DEFAULT NULL, "criAuditLogActionID" integer DEFAULT NULL,
     "criUserID" integer DEFAULT NULL, "criUserDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
@@ -772,7 +773,7 @@ CREATE OR REPLACE FUNCTION "srptAuditLog"("criStartDate" timestamp DEFAULT NULL,
 RETURNS TABLE ("AuditLogDate" timestamp, "UserID" integer, "FirstName" text, "LastName" text, "AuditLogCategory" text,
                "AuditLogItem" text, "AuditLogAction" text, "ID" integer, "Name" text, "AuditLogDetail" text)
 LANGUAGE sql STABLE AS $$
-    SELECT l."AuditLogDate", l."UserID", u."FirstName", u."LastName", c."AuditLogCategory", i."AuditLogItem", a."AuditLogAction",
+    SELECT l."AuditLogDate", l."UserID", u."FirstName", u."LastName", c."AuditLogCategory", coalesce(i."AuditLogItem", ''), a."AuditLogAction",
            coalesce(l."ChildID", l."FamilyID", l."ProviderID", l."ScheduleID"),
            coalesce(nullif(concat_ws(' ', l."ChildFirstName", l."ChildLastName"), ''), nullif(concat_ws(' ', l."FamilyFirstName", l."FamilyLastName"), ''), l."ProviderName"),
            l."AuditLogDetail"

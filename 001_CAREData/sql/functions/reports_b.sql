@@ -290,7 +290,8 @@ RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "Address" text, "Primary
 LANGUAGE sql STABLE AS $$ SELECT * FROM "srptChildEmergencyContact"("criChildID") $$;
 
 -- J133: compliance tasks (type 1 family, 2 schedule (the child's), 3 provider; 0 all) of a division. CompletedStatus 1 completed,
--- 2 not completed, 0 all. SortOption 1 by subject name, 2 by due date.
+-- 2 not completed, 0 all. SortOption 1 by subject name, 2 by due date. ComplianceTypeID is the ID the layout prints beside
+-- the subject (the family's, the child's or the provider's).
 CREATE OR REPLACE FUNCTION "srptCompliance"("criDivisionID" double precision DEFAULT 0, "criCompletedStatus" double precision DEFAULT 0,
     "criCompletionDateFrom" timestamp DEFAULT NULL, "criCompletionDateTo" timestamp DEFAULT NULL, "criDueDateFrom" timestamp DEFAULT NULL,
     "criDueDateTo" timestamp DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
@@ -303,24 +304,24 @@ RETURNS TABLE ("ComplianceTask" text, "CompletionDate" timestamp, "Memo" text, "
 LANGUAGE sql STABLE AS $$
     WITH t AS (
         SELECT 1 ty, 'Family' tyn, fc."FamilyComplianceID" id, fc."SpecialistID" sid, fc."DueDate" due, ft."ComplianceTaskID" task, ft."Memo" memo,
-               ft."CompletionDate" done, f."FamilyID" subj, f."PrimaryFirstName" || ' ' || f."PrimaryLastName" nm, f."PrimaryLastName" ln, f."PrimaryFirstName" fn,
+               ft."CompletionDate" done, f."FamilyID" subj, f."FamilyID" xid, f."PrimaryFirstName" || ' ' || f."PrimaryLastName" nm, f."PrimaryLastName" ln, f."PrimaryFirstName" fn,
                coalesce(f."MailAddress1", f."Address1") ad, coalesce(f."MailCity", f."City") ci, coalesce(f."MailState", f."State") st,
                coalesce(f."MailZipCode", f."ZipCode") zc, f."PrimaryHomePhone" ph, f."DivisionID" div, NULL::timestamp svc0, NULL::timestamp svc1
         FROM "tblFamilyCompliance" fc JOIN "tblFamilyComplianceTask" ft ON ft."FamilyComplianceID" = fc."FamilyComplianceID"
         JOIN "tblFamily" f ON f."FamilyID" = fc."FamilyID"
         UNION ALL
         SELECT 3, 'Provider', pc."ProviderComplianceID", pc."SpecialistID", pc."DueDate", pt."ComplianceTaskID", pt."Memo", pt."CompletionDate",
-               p."ProviderID", p."ProviderName", p."ProviderName", p."ProviderName", coalesce(p."MailAddress1", p."Address1"), coalesce(p."MailCity", p."City"),
+               p."ProviderID", p."ProviderID", p."ProviderName", p."ProviderName", p."ProviderName", coalesce(p."MailAddress1", p."Address1"), coalesce(p."MailCity", p."City"),
                coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode"), p."Phone", NULL, p."ServiceStartDate", p."ServiceStopDate"
         FROM "tblProviderCompliance" pc JOIN "tblProviderComplianceTask" pt ON pt."ProviderComplianceID" = pc."ProviderComplianceID"
         JOIN "tblProvider" p ON p."ProviderID" = pc."ProviderID"
         UNION ALL
         SELECT 2, 'Schedule', sc."ScheduleComplianceID", sc."SpecialistID", sc."DueDate", st."ComplianceTaskID", st."Memo", st."CompletionDate",
-               s."ScheduleID", c."FirstName" || ' ' || c."LastName", c."LastName", c."FirstName", f."Address1", f."City", f."State", f."ZipCode",
+               s."ScheduleID", c."ChildID", c."FirstName" || ' ' || c."LastName", c."LastName", c."FirstName", f."Address1", f."City", f."State", f."ZipCode",
                f."PrimaryHomePhone", f."DivisionID", s."StartDate", s."StopDate"
         FROM "tblScheduleCompliance" sc JOIN "tblScheduleComplianceTask" st ON st."ScheduleComplianceID" = sc."ScheduleComplianceID"
         JOIN "tblSchedule" s ON s."ScheduleID" = sc."ScheduleID" JOIN "tblChild" c ON c."ChildID" = s."ChildID" JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID")
-    SELECT k."ComplianceTask", t.done, t.memo, t.sid, sp."FirstName" || ' ' || sp."LastName", t.subj, t.nm, t.ad, t.ty, t.ph, t.ty, t.id, t.due,
+    SELECT k."ComplianceTask", t.done, t.memo, t.sid, sp."FirstName" || ' ' || sp."LastName", t.subj, t.nm, t.ad, t.xid, t.ph, t.ty, t.id, t.due,
            t.ln, t.fn, t.ci, t.st, t.zc
     FROM t JOIN "tlkpComplianceTask" k ON k."ComplianceTaskID" = t.task
     LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = t.sid
@@ -784,8 +785,8 @@ LANGUAGE sql STABLE AS $$
       AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleEffectiveDateFrom") >= "criScheduleEffectiveDateFrom")
 $$;
 
--- J121/J122: CD-9608 (children in subsidized care whose schedules overlap the dates; ExceptionalNeeds 1 with a special
--- need, 0 without, 2 all). ReportFormat 2/3: a letter a child to the family (Language 1 Spanish families only, 0 all),
+-- J121/J122: CD-9608 (children eleven or twelve years old at some time in the dates, in subsidized care whose schedules
+-- overlap the dates; ExceptionalNeeds 1 with a special need, 0 without, 2 all). ReportFormat 2/3: a letter a child to the family (Language 1 Spanish families only, 0 all),
 -- Copies times; 4: a mailing label a family; 1 (CD-9608B): the summary counts — section II: A served, B with the CD-9608
 -- on file, C transferred, D remaining in subsidized care; section III: those remaining by reason (A–I, the reason's
 -- order), part time (under 30 weekly hours) and all; the estimated monthly savings of the transferred — or with
@@ -816,6 +817,7 @@ LANGUAGE sql STABLE AS $$
           AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
           AND (coalesce("criExceptionalNeeds", 2) = 2 OR ("criExceptionalNeeds" = 1) = EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = c."ChildID"))
           AND (coalesce("criLanguage", 0) = 0 OR f."Spanish")
+          AND c."BirthDate" + interval '11 years' <= "criStopDate" AND c."BirthDate" + interval '13 years' > "criStartDate"
           AND EXISTS (SELECT 1 FROM "tblSchedule" s WHERE s."ChildID" = c."ChildID" AND s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", "criStartDate") >= "criStartDate")),
     a AS (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1),
     lines AS (
