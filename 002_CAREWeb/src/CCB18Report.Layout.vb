@@ -3,8 +3,11 @@ Partial Class CCB18Report
     Private Sub InitializeComponent()
         DesignerLayout.CreateDeclaredControls(Me)
         DesignerLayout.LayOutDeclaredControls(Me)
-        ' The header labels that FetchData fills, one under another in the page header.
-        For Each header In {lblCounty, lblVersion, lblYear, lblQuarter, lblDate}
+        ' The count boxes show the procedure's columns of their names (the month's counts of lines A1 and A2).
+        A1Month1Cnt.DataField = "A1Month1Cnt"
+        A2Month1Cnt.DataField = "A2Month1Cnt"
+        ' The header labels that FetchData fills and the count boxes, one under another in the page header.
+        For Each header In {lblCounty, lblVersion, lblYear, lblQuarter, lblDate, A1Month1Cnt, A2Month1Cnt}
             header.Top = PageHeader.Height
             header.Width = 7.5!
             header.Height = 0.2!

@@ -180,7 +180,7 @@ Namespace GrapeCity.ActiveReports
                 Next
                 For Each kv In Summaries
                     Dim src = Source(kv.Key)
-                    If src Is Nothing OrElse kv.Key.SummaryType = SummaryType.PageCount Then Continue For
+                    If src Is Nothing OrElse Kind(kv.Key) = SummaryType.PageCount Then Continue For
                     Dim v = Eval(src)
                     kv.Value.Add(v, If(String.IsNullOrEmpty(kv.Key.DistinctField), v, Eval(kv.Key.DistinctField)))
                 Next
@@ -232,8 +232,15 @@ Namespace GrapeCity.ActiveReports
         End Function
 
         Private Shared Function Source(tb As TextBox) As String
+            If Kind(tb) <> tb.SummaryType Then Return tb.Aggregate
             If Not String.IsNullOrEmpty(tb.DataField) Then Return tb.DataField
             Return tb.Expression
+        End Function
+
+        ' A page count box whose text sums an expression is a sub-total of it over its summary group.
+        Private Shared Function Kind(tb As TextBox) As SummaryType
+            If tb.SummaryType = SummaryType.PageCount AndAlso tb.Aggregate IsNot Nothing Then Return SummaryType.SubTotal
+            Return tb.SummaryType
         End Function
 
         Private Function FieldValues() As Object()
@@ -268,7 +275,7 @@ Namespace GrapeCity.ActiveReports
             ActiveGroups(level) = NextGroupId
             Dim name = Headers(level).Name
             For Each kv In Summaries
-                If kv.Key.SummaryType = SummaryType.SubTotal AndAlso kv.Key.SummaryRunning <> SummaryRunning.All AndAlso
+                If Kind(kv.Key) = SummaryType.SubTotal AndAlso kv.Key.SummaryRunning <> SummaryRunning.All AndAlso
                    String.Equals(kv.Key.SummaryGroup, name, StringComparison.OrdinalIgnoreCase) Then kv.Value.Reset()
             Next
         End Sub
@@ -424,7 +431,7 @@ Namespace GrapeCity.ActiveReports
         Private Sub Bind(c As ARControl)
             Dim tb = TryCast(c, TextBox)
             If tb IsNot Nothing Then
-                If tb.SummaryType = SummaryType.PageCount Then
+                If Kind(tb) = SummaryType.PageCount Then
                     tb.Bind(Doc.Pages.Count)
                 ElseIf tb.SummaryType <> SummaryType.None Then
                     If Not Summaries.ContainsKey(tb) Then Summaries(tb) = New Summary()
@@ -445,7 +452,7 @@ Namespace GrapeCity.ActiveReports
             Dim items As New List(Of PageItem)
             If TypeOf c Is TextBox Then
                 Dim tb = DirectCast(c, TextBox)
-                If tb.SummaryType = SummaryType.PageCount Then
+                If Kind(tb) = SummaryType.PageCount Then
                     AddText(items, c, tb.Text, tb.Style, False, grow).ForEach(Sub(i) i.Deferred = "{PageCount}")
                 Else
                     AddText(items, c, tb.Text, tb.Style, tb.CanGrow, grow)

@@ -246,7 +246,7 @@ Namespace GrapeCity.ActiveReports
                     End While
                     Dim name = s.Substring(start, pos - start)
                     If Peek() <> "("c Then Return lookup(name)
-                    ' nz(value, default): the default where value is null.
+                    ' nz(value, default): the default where value is null; isnull(value); iif(condition, then, else).
                     pos += 1
                     Dim args As New List(Of Object) From {Concat()}
                     While Peek() = ","c
@@ -255,9 +255,14 @@ Namespace GrapeCity.ActiveReports
                     End While
                     Peek()
                     pos += 1
-                    If name.Equals("nz", StringComparison.OrdinalIgnoreCase) Then
-                        Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, If(args.Count > 1, args(1), ""), args(0))
-                    End If
+                    Select Case name.ToLowerInvariant()
+                        Case "nz"
+                            Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, If(args.Count > 1, args(1), ""), args(0))
+                        Case "isnull"
+                            Return args(0) Is Nothing OrElse TypeOf args(0) Is DBNull
+                        Case "iif"
+                            Return If(IsTrue(args(0)), args(1), args(2))
+                    End Select
                 End If
                 Throw New FormatException(s)
             End Function

@@ -170,6 +170,8 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
 
         ' A designer Text that starts with "=" is an expression, kept for each run.
         Friend Expression As String
+        ' A designer Text "=Sum(expression)": what the box's summary adds up, as "=expression".
+        Friend Aggregate As String
 
         ' Value is the bound or assigned value; Text is what shows: the Value in its OutputFormat, until
         ' Text itself is set (a designer's text shows until a value comes).
@@ -192,6 +194,8 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
             End Get
             Set(value As String)
                 If value IsNot Nothing AndAlso value.StartsWith("=") AndAlso String.IsNullOrEmpty(DataField) Then Expression = value
+                Dim sum = System.Text.RegularExpressions.Regex.Match(If(value, ""), "^=\s*Sum\((.*)\)$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                If sum.Success Then Aggregate = "=" & sum.Groups(1).Value
                 _text = value
                 _textSet = True
             End Set

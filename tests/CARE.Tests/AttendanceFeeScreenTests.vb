@@ -149,6 +149,8 @@ Public Class AttendanceFeeScreenTests
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, printAction, SiteFixture.Form("UserID", "1", "FamilyID", CStr(d.FamilyID), "ReferenceNo", "CK" & d.FamilyID, "ExportFormat", "PDF")))
         Assert.StartsWith("%PDF", pdf)
         Assert.Contains("(CK" & d.FamilyID & ") Tj", pdf)
+        ' The receipt's amount box, beside its "$": what it applied.
+        Assert.Matches("\(60\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", pdf)
     End Sub
 
     <Fact>

@@ -208,7 +208,10 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J118_CashReceiptRegister()
-        AssertPdf(Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1"), "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        Dim file = Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1")
+        AssertPdf(file, "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        ' The receipt's amount box: the 40 it applied, beside its date.
+        Assert.Matches("\(40\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", file)
         Assert.Equal("True", Report("/Reports/CashReceiptRegisterReport/HasData", "DivisionID", "0"))
     End Sub
 
@@ -223,6 +226,19 @@ Public Class ReportsATests
         Site.Fetch(Site.Cookies, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
                   "Kim Kid" & T, "8", "@", "A", "Agency " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J119_CCB18PrintsTheMonthsCounts()
+        ' The family alone in a division of its own: one child and one family served in February 2026, none a year before.
+        Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
+                           "SELECT max(""DivisionID"") + 1, 'D', 'Division " & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""").ToString()
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & " WHERE ""FamilyID"" = " & Fam)
+        Dim form = {"DivisionID", division, "Month", "2", "DateSubmitted", "03/01/2026", "CountyName", "County " & T, "Version", "V" & T}
+        Assert.Matches("\(February\) Tj ET\s+BT [^(]*\(03/01/2026\) Tj ET\s+BT [^(]*\(1\) Tj ET\s+BT [^(]*\(1\) Tj",
+                       Report("/Reports/CCB18Report/DisplayReport", form.Concat({"Year", "2026"}).ToArray()))
+        Assert.Matches("\(03/01/2026\) Tj ET\s+BT [^(]*\(0\) Tj ET\s+BT [^(]*\(0\) Tj",
+                       Report("/Reports/CCB18Report/DisplayReport", form.Concat({"Year", "2025"}).ToArray()))
     End Sub
 
     ''' <summary>A report procedure called the way ReportController.Preview calls it; its rows.</summary>

@@ -105,7 +105,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J152_J154_FeeReceiptAndRegister()
         AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
-                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT")
+                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
         ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
         AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
                        "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),
@@ -235,7 +235,7 @@ Public Class ReportsCTests
         Sql("DELETE FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" IN (SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam & "); " &
             "DELETE FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam)
         Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", "2", "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
-                          "FamilyTermShow", "2", "ChildTermShow", "2", "SizeFrom", "", "SizeTo", "", "IncomeTotalFrom", "", "IncomeTotalTo", "")
+                          "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "SizeFrom", "", "SizeTo", "", "IncomeTotalFrom", "", "IncomeTotalTo", "")
         AssertPdf(file, "Pat Fam" & T)
     End Sub
 

@@ -1204,16 +1204,18 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i.item, i.ln, i.fn
 $$;
 
--- The CCB-18 report: each item's count, with the division's header comments and contact.
+-- The CCB-18 report: each item's count, with the division's header comments and contact; on each row the month's counts
+-- of line A1 (children served) and A2 (families served) that the form's count boxes show.
 CREATE OR REPLACE FUNCTION "srptCCB18"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0)
 RETURNS TABLE ("MemberID" integer, "LineDescription" text, "Item_SubCategoryDescription" text, "Item_SubSubCategoryDescription" text,
-               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text)
+               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text,
+               "A1Month1Cnt" bigint, "A2Month1Cnt" bigint)
 LANGUAGE sql STABLE AS $$
     SELECT n.item, 'Line ' || n.item, n.d, coalesce(count(x."ID"), 0)::text, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
            coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
            coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All'),
-           h."ContactPerson", h."Comments"
+           h."ContactPerson", h."Comments", sum(count(x."ID")) FILTER (WHERE n.item = 1) OVER ()::bigint, sum(count(x."ID")) FILTER (WHERE n.item = 2) OVER ()::bigint
     FROM (VALUES (1, 'Children served'), (2, 'Families served'), (3, 'Children who started'), (4, 'Children who left')) n(item, d)
     LEFT JOIN "srptCCB18_Detail"("criStartDate", "criStopDate", "criDivisionID", "criProgramGroupID") x ON x."Item_SubCategory" = n.item
     LEFT JOIN "tblCCB18_Header" h ON h."DivisionID" = "criDivisionID"
