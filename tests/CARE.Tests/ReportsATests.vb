@@ -65,6 +65,17 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub ScheduleMaxHoursCountOnlyTheRowsOfTheirPaymentType()
+        ' The schedule's working copy has a 12-hour day of its payment type: over a 10-hour day for that type, not for another.
+        Sql("INSERT INTO ""tmpScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""Variable"", ""Hours"", ""WeeklyHours"", ""Evening"", ""Weekend"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"") " &
+            "SELECT ""ScheduleID"", ""PaymentTypeID"", false, 12, 60, false, false, false, false, false, false, false FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = " & Sch)
+        Dim count = "SELECT ""sfrmSchedule_ValidateMaxHoursPer{0}""(" & Sch & ", {1}, '{2}')"
+        Assert.Equal(1, Sql(String.Format(count, "Day", 10, "C" & T)))
+        Assert.Equal(0, Sql(String.Format(count, "Day", 10, "X" & T)))
+        Assert.Equal(0, Sql(String.Format(count, "Week", 50, "X" & T)))
+    End Sub
+
+    <Fact>
     Public Sub J093_AccrualSummary()
         AssertPdf(Report("/Reports/AccrualSummaryReport/DisplayReport", "DivisionID", "0", "Year", "2026", "Month", "3", "ProgramID", Prog.ToString()),
                   "Program " & T, "1234.5600")
