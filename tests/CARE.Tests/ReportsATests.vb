@@ -65,6 +65,17 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub ScheduleMaxHoursCountOnlyTheRowsOfTheirPaymentType()
+        ' The schedule's working copy has a 12-hour day of its payment type: over a 10-hour day for that type, not for another.
+        Sql("INSERT INTO ""tmpScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""Variable"", ""Hours"", ""WeeklyHours"", ""Evening"", ""Weekend"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"") " &
+            "SELECT ""ScheduleID"", ""PaymentTypeID"", false, 12, 60, false, false, false, false, false, false, false FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = " & Sch)
+        Dim count = "SELECT ""sfrmSchedule_ValidateMaxHoursPer{0}""(" & Sch & ", {1}, '{2}')"
+        Assert.Equal(1, Sql(String.Format(count, "Day", 10, "C" & T)))
+        Assert.Equal(0, Sql(String.Format(count, "Day", 10, "X" & T)))
+        Assert.Equal(0, Sql(String.Format(count, "Week", 50, "X" & T)))
+    End Sub
+
+    <Fact>
     Public Sub J093_AccrualSummary()
         AssertPdf(Report("/Reports/AccrualSummaryReport/DisplayReport", "DivisionID", "0", "Year", "2026", "Month", "3", "ProgramID", Prog.ToString()),
                   "Program " & T, "1234.5600")
@@ -73,6 +84,9 @@ Public Class ReportsATests
     <Fact>
     Public Sub J094_ACF700_AndItsDateChecks()
         AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "Children served")
+        ' The dates and the division posted select the payments: none in 2019, none in a division that has none.
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2019", "StopDate", "12/31/2019"), "There is no data for the criteria you entered for this report.")
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "99", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "There is no data for the criteria you entered for this report.")
         Assert.Contains("You must enter a start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StopDate", "12/31/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
     End Sub
@@ -184,8 +198,10 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J111_AuditLog()
-        AssertPdf(Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026"),
-                  "Changed " & T)
+        Dim file = Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026")
+        AssertPdf(file, "Changed " & T)
+        ' The provider's one entry (of no item) is counted.
+        Assert.Matches("\(1\) Tj ET\s+BT [^(]*\(Total Items:\) Tj", file)
     End Sub
 
     <Fact>
@@ -203,7 +219,10 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J118_CashReceiptRegister()
-        AssertPdf(Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1"), "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        Dim file = Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1")
+        AssertPdf(file, "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        ' The receipt's amount box: the 40 it applied, beside its date.
+        Assert.Matches("\(40\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", file)
         Assert.Equal("True", Report("/Reports/CashReceiptRegisterReport/HasData", "DivisionID", "0"))
     End Sub
 
@@ -218,6 +237,19 @@ Public Class ReportsATests
         Site.Fetch(Site.Cookies, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
                   "Kim Kid" & T, "8", "@", "A", "Agency " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J119_CCB18PrintsTheMonthsCounts()
+        ' The family alone in a division of its own: one child and one family served in February 2026, none a year before.
+        Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
+                           "SELECT max(""DivisionID"") + 1, 'D', 'Division " & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""").ToString()
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & " WHERE ""FamilyID"" = " & Fam)
+        Dim form = {"DivisionID", division, "Month", "2", "DateSubmitted", "03/01/2026", "CountyName", "County " & T, "Version", "V" & T}
+        Assert.Matches("\(February\) Tj ET\s+BT [^(]*\(03/01/2026\) Tj ET\s+BT [^(]*\(1\) Tj ET\s+BT [^(]*\(1\) Tj",
+                       Report("/Reports/CCB18Report/DisplayReport", form.Concat({"Year", "2026"}).ToArray()))
+        Assert.Matches("\(03/01/2026\) Tj ET\s+BT [^(]*\(0\) Tj ET\s+BT [^(]*\(0\) Tj",
+                       Report("/Reports/CCB18Report/DisplayReport", form.Concat({"Year", "2025"}).ToArray()))
     End Sub
 
     ''' <summary>A report procedure called the way ReportController.Preview calls it; its rows.</summary>

@@ -339,8 +339,8 @@ LANGUAGE sql STABLE AS $$
                          AND a."AttendanceDate" BETWEEN x."StartDate" AND x."StopDate") hrs
                FROM "rptaPayments"(1) x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
                LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID"
-               WHERE NOT x."Void" AND x."StartDate" <= "StopDate" AND x."StopDate" >= "StartDate"
-                 AND (coalesce("DivisionID", 0) = 0 OR x."DivisionID" = "DivisionID"))
+               WHERE NOT x."Void" AND x."StartDate" <= "srptACF700"."StopDate" AND x."StopDate" >= "srptACF700"."StartDate"
+                 AND (coalesce("srptACF700"."DivisionID", 0) = 0 OR x."DivisionID" = "srptACF700"."DivisionID"))
     SELECT a."AgencyName", a."Address1", concat(a."City", ', ', a."State", ' ', a."ZipCode"), a."Contact", a."Phone", a."Extension",
            'Children served'::text, count(DISTINCT l."FamilyID"),
            round(count(DISTINCT l."ChildID")::numeric / nullif(count(DISTINCT l."FamilyID"), 0), 2),
@@ -764,7 +764,8 @@ LANGUAGE sql STABLE AS $$
     GROUP BY x."TimeSheetStatus" ORDER BY 1
 $$;
 
--- The audit log entries in the period that the criteria select (the user's division with UserDivisionID).
+-- The audit log entries in the period that the criteria select (the user's division with UserDivisionID). An entry of no
+-- item (ID 0) has an empty item, which the layout's "Total Items" counts as it counts each item listed.
 CREATE OR REPLACE FUNCTION "srptAuditLog"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criAuditLogCategoryID" integer DEFAULT NULL, "criAuditLogItemID" integer DEFAULT NULL, "criAuditLogActionID" integer DEFAULT NULL,
     "criUserID" integer DEFAULT NULL, "criUserDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT NULL,
@@ -772,7 +773,7 @@ CREATE OR REPLACE FUNCTION "srptAuditLog"("criStartDate" timestamp DEFAULT NULL,
 RETURNS TABLE ("AuditLogDate" timestamp, "UserID" integer, "FirstName" text, "LastName" text, "AuditLogCategory" text,
                "AuditLogItem" text, "AuditLogAction" text, "ID" integer, "Name" text, "AuditLogDetail" text)
 LANGUAGE sql STABLE AS $$
-    SELECT l."AuditLogDate", l."UserID", u."FirstName", u."LastName", c."AuditLogCategory", i."AuditLogItem", a."AuditLogAction",
+    SELECT l."AuditLogDate", l."UserID", u."FirstName", u."LastName", c."AuditLogCategory", coalesce(i."AuditLogItem", ''), a."AuditLogAction",
            coalesce(l."ChildID", l."FamilyID", l."ProviderID", l."ScheduleID"),
            coalesce(nullif(concat_ws(' ', l."ChildFirstName", l."ChildLastName"), ''), nullif(concat_ws(' ', l."FamilyFirstName", l."FamilyLastName"), ''), l."ProviderName"),
            l."AuditLogDetail"
@@ -1203,16 +1204,18 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i.item, i.ln, i.fn
 $$;
 
--- The CCB-18 report: each item's count, with the division's header comments and contact.
+-- The CCB-18 report: each item's count, with the division's header comments and contact; on each row the month's counts
+-- of line A1 (children served) and A2 (families served) that the form's count boxes show.
 CREATE OR REPLACE FUNCTION "srptCCB18"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0)
 RETURNS TABLE ("MemberID" integer, "LineDescription" text, "Item_SubCategoryDescription" text, "Item_SubSubCategoryDescription" text,
-               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text)
+               "FilterMonth" text, "FilterYear" text, "FilterDivision" text, "FilterProgramGroup" text, "FirstName" text, "GeneralComments" text,
+               "A1Month1Cnt" bigint, "A2Month1Cnt" bigint)
 LANGUAGE sql STABLE AS $$
     SELECT n.item, 'Line ' || n.item, n.d, coalesce(count(x."ID"), 0)::text, to_char("criStartDate", 'FMMonth'), to_char("criStartDate", 'YYYY'),
            coalesce((SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"), 'All'),
            coalesce((SELECT g."ProgramGroup" FROM "tlkpProgramGroup" g WHERE g."ProgramGroupID" = "criProgramGroupID"), 'All'),
-           h."ContactPerson", h."Comments"
+           h."ContactPerson", h."Comments", sum(count(x."ID")) FILTER (WHERE n.item = 1) OVER ()::bigint, sum(count(x."ID")) FILTER (WHERE n.item = 2) OVER ()::bigint
     FROM (VALUES (1, 'Children served'), (2, 'Families served'), (3, 'Children who started'), (4, 'Children who left')) n(item, d)
     LEFT JOIN "srptCCB18_Detail"("criStartDate", "criStopDate", "criDivisionID", "criProgramGroupID") x ON x."Item_SubCategory" = n.item
     LEFT JOIN "tblCCB18_Header" h ON h."DivisionID" = "criDivisionID"
