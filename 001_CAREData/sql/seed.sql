@@ -528,11 +528,11 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 -- utilities: the case number input mask switch that the system options screen reads without a default (off: one mask).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'MultipleCaseNumberMask', 'False' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'MultipleCaseNumberMask');
--- reports-c: the family notice of action's layout options, read without a default (ZENROVEX 4: the default staff
--- layout; the others their standard ones; fee projections off), and the NOA screen's "print first page only" default
+-- reports-c: the family notice of action's layout options, read without a default (ZENROVEX 10: the default layout,
+-- whose action forms the notice screen has; the others their standard ones; fee projections off), and the NOA screen's "print first page only" default
 -- (frmFamilyNOAEdit.PrintFirstPageOnly's DefaultValue, off) that the NOA report reads.
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
-    SELECT v.n, v.v FROM (VALUES ('FamilyNOAFormatZENROVEX', '4'), ('FamilyNOAFormatZALDEMEX', '0'), ('FamilyNOAFormatDALLAFEN', '0'),
+    SELECT v.n, v.v FROM (VALUES ('FamilyNOAFormatZENROVEX', '10'), ('FamilyNOAFormatZALDEMEX', '0'), ('FamilyNOAFormatDALLAFEN', '0'),
         ('RequestForDocumentationFormat', '0'), ('EnableNOAFamilyFeeProjection', '0'), ('EnableCDSSNOAFamilyFeeProjection', '0'),
         ('FamilyNOADefaultNOAType', '1')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
@@ -550,3 +550,81 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
 -- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');
+-- seed: the other system options that the code reads (GetSystemOption in CAREData and CAREWeb, the report classes'
+-- parameters, the SQL functions), each with the value its readers take when it is unset (switches off, the standard
+-- formats, no limits, no dates), so that the options screen, which only changes rows that exist, can set them. The family
+-- division history is on: its records are made only by a division transfer while it is on (J024).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT v.n, v.v FROM (VALUES
+        ('801ASMI', '85'), ('MaxStateMedianFamilyIncomePercentage', '85'), ('AccountClosingDate', ''), ('ChildAgeAsOfDate', ''),
+        ('CertificateBarcode', 'False'), ('CertificateHideScheduleStop', 'False'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
+        ('ReportTitle', '0'), ('ProviderNOAFormat', '1'), ('ProviderNOACertificateProviderAddress', '0'),
+        ('AttendancePayExcusedAbsencesExempt', 'False'), ('AttendancePayExcusedAbsencesLicensed', 'False'),
+        ('AttendancePayUnexcusedAbsencesExempt', 'False'), ('AttendancePayUnexcusedAbsencesLicensed', 'False'),
+        ('DisplayAdjustmentFactors8501Detail', 'False'), ('DisplayAdjustmentFactors9500Detail', 'False'),
+        ('FamilyDivisionHistory', 'True'), ('OnlyShowMyCaseLoad', 'False'), ('PreExportErrorReport', 'False'),
+        ('SetWaiveFeeForIncomeEntryBasedOnIncomeSource', 'False'), ('TimesheetEntryNullScheduleStartDate', 'False'),
+        ('VoucherExportToFile', 'False'), ('DefaultExportFile', ''), ('TimeSheetDueDay', '5'), ('FoodProgramEligibilityAgencyName', ''),
+        ('CheckRegisterFormat', '1'), ('FENVARIO8501Format', '1'), ('FENVARIO9500Format', '1'), ('FamilyFeeReceiptFormat', '1'),
+        ('ProjectionFormat', '1'), ('ProviderPaymentRequestFormat', '1'), ('ProviderPaymentRequestProviderAddress', '1'),
+        ('TimeSheetReportFormat', '11'), ('HourlyChildCountFormat', '0'), ('SignInSheetFormat', '0'), ('MELRATIA9600FamilyAddress', '1'),
+        ('TimeSheetFamilyAddress', '1'), ('TimeSheetProviderAddress', '1'), ('TimeSheetEntryFormDefaultControl', 'txtTimeSheetID'),
+        ('AllowCertStartGreaterThanFamilyTerm', '0'), ('AllowDupFamilyEmail', '0'), ('AllowFamilyTermGreaterThanCertStop', '0'),
+        ('AllowNeedScheduleForAllNeeds', '0'), ('AutofillTimeSheetControlNumber', '0'), ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '0'),
+        ('DaysPastNOAAppealDate', '0'), ('DaysPastNOAEffectiveDate', '0'), ('DefaultIncomeNOAEffectiveDate', '0'),
+        ('DefaultInitialAndRecertOptInIncomeToBlank', '0'), ('DefaultInvoiceDate', '0'), ('DefaultMethodNOA', '0'),
+        ('Disable9600Signature', '0'), ('DisableProviderScheduleAlertinPPEntry', '0'), ('DisplayTimeSheetError', '0'),
+        ('DocumentCategorySortOrder', '0'), ('EnableAttendanceBasedCalculation', '0'), ('EnableCheckWriting', '0'),
+        ('EnableMOTCalculation', '0'), ('EnableVoucherFundingSourceTransfer', '0'), ('FamilyDisableNotificationOfCopyMainAddress', '0'),
+        ('FamilyFeeStatementAsOfDefaultToLastTransaction', '0'), ('FamilyIncomeExceedsMaxPercentNotification', '0'),
+        ('FamilyIncomeExceedsMaxPercentNotificationRecert', '0'), ('FamilyNOADisplayHoursText', '0'), ('FamilyNOATabFormat', '0'),
+        ('FamilyOpenInvoicesOlderThanNotification', '0'), ('FeeHistoryInvoiceLisitngOrder', '0'), ('FixedFeeSortOrder', '0'),
+        ('GenerateChangeIncomeNOA', '0'), ('GenerateInitialIncomeAssessmentNOA', '0'), ('InactiveSpecialistValidation', '0'),
+        ('IncomeEffectiveDateCurrentDate', '0'), ('IncomeFeeEffectiveDateDays', '0'), ('LimitationOnOnOpDaysWhenExceedMax', '0'),
+        ('MaxDaysOldOpenInvoiceDate', '0'), ('MaximumProviderNonOPDays', '0'), ('MonthsAfterCashAidTermDate', '0'),
+        ('NewComplianceTaskOnCertificationDateMod', '0'), ('NotifyFamilyCellPhone', '0'), ('NotifyFamilyEmail', '0'),
+        ('NotifyIncomeCheckUponNewChild', '0'), ('PPQDuplicateValidation', '0'), ('PaymentsIntoGEARSExport', '0'),
+        ('PreventCheckNumberReuse', '0'), ('PrintAddressNOA', '0'), ('PrintAddressNOA_ZALDEMEX', '0'),
+        ('RequestForDocumentationGenerateGeneralNote', '0'), ('RequestForDocumentationGenerateReviewDate', '0'),
+        ('RequirePrimaryParentNeedStatus', '0'), ('ScheduleAgeBracket', '0'), ('ScheduleMaxHoursPerDay', '0'), ('ScheduleMaxHoursPerWeek', '0'),
+        ('TimeSheetEntryDuplicateValidation', '0'), ('TimeSheetScheduleProrationMethod', '0'), ('TimeSheetStatusBatch', '0'),
+        ('TimeSheetStatusEntriesPerBatch', '0'), ('UpdateComplianceSpecialist', '0'), ('UseLastTransactionDate', '0'), ('VoucherVoid', '0'),
+        ('IncomeCalculationHourly', '0'), ('IncomeCalculationDaily', '0'), ('IncomeCalculationWeekly', '0'), ('IncomeCalculationBiweekly', '0'),
+        ('IncomeCalculationSemiMonthly', '0'), ('IncomeCalculationMonthly', '0'), ('IncomeCalculationBimonthly', '0'),
+        ('IncomeCalculationAnnually', '0'), ('HourlyMultiplier', '0'), ('DailyMultiplier', '0'), ('WeeklyMultiplier', '0'),
+        ('BiweeklyMultiplier', '0'), ('SemiMonthlyMultiplier', '0'), ('MonthlyMultiplier', '0'), ('BimonthlyMultiplier', '0'),
+        ('AnnuallyMultiplier', '0')) v(n, v)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
+-- seed: the column titles of the payment queue and voucher history lists (ProviderPaymentQueueLabel1-7, VoucherHistoryLabel1-7).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT p || i, '' FROM unnest(ARRAY['ProviderPaymentQueueLabel', 'VoucherHistoryLabel']) p, generate_series(1, 7) i
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = p || i);
+-- seed: the fixed lookup rows that the code names by code or id and no screen makes. Family note types: 01 a case note,
+-- 02 a text message (FamilyCaseNoteRepository). NOA types: 0 a template's "none" (not offered),
+-- 5 the one a new notice takes (FamilyNOAController.Add,
+-- FamilyIncomeFeeHistoryRepository.GenerateNOA), 1 the notice report's default (FamilyNOADefaultNOAType), 2 and 4 the
+-- county's forms (DisplayActionForm). Certificate report types 0-10 (Enumerations.CertificateReportType), shown or hidden
+-- on Setup. Family members A, B and C (FamilyNeedStatusRepository.ParentsList). Rate types 1 hourly, 2 daily, 3 weekly,
+-- 4 monthly, as the payment functions take their units, coded 01-04 (ValidateRateTypeUnits, ValidateRMR). Care times
+-- 1 full time (code 01, the full-time rate and co-payment in spCalc) and 2 part time, by the hours of a day.
+INSERT INTO "tlkpFamilyNoteType" ("FamilyNoteType", "FamilyNoteTypeCode", "Message")
+    SELECT v.n, v.c, v.m FROM (VALUES ('Case Note', '01', false), ('Text Message', '02', true)) v(n, c, m)
+    WHERE NOT EXISTS (SELECT 1 FROM "tlkpFamilyNoteType" t WHERE t."FamilyNoteTypeCode" = v.c);
+INSERT INTO "tlkpNOAType" ("NOATypeID", "NOAType") VALUES
+    (0, 'None'), (1, 'Notice of Action'), (2, 'County Notice of Action'), (3, 'Notice of Termination'), (4, 'County Approval Notice'),
+    (5, 'Income Assessment') ON CONFLICT DO NOTHING;
+INSERT INTO "tlkpCertificateType" ("TypeID", "Type", "Show") VALUES
+    (0, 'NOA', true), (1, 'NOA Termination', true), (2, 'Default', true), (3, 'Combined Schedule', true), (4, 'Family', true),
+    (5, 'DradaBex', false), (6, 'IxroTo', false), (7, 'Agreement', true), (8, 'ELRATIA CareNet', false), (9, 'Bananas', false),
+    (10, 'Request for Documentation', true) ON CONFLICT DO NOTHING;
+INSERT INTO "tlkpFamilyMember" ("FamilyMemberID", "FamilyMember", "FamilyMemberCode") VALUES
+    (1, 'Primary Parent', 'A'), (2, 'Secondary Parent', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING;
+INSERT INTO "tlkpRateType" ("RateTypeID", "RateType", "RateTypeCode") VALUES
+    (1, 'Hourly', '01'), (2, 'Daily', '02'), (3, 'Weekly', '03'), (4, 'Monthly', '04') ON CONFLICT DO NOTHING;
+INSERT INTO "tlkpCareTime" ("CareTimeID", "CareTime", "CareTimeCode", "HoursStart", "HoursStop") VALUES
+    (1, 'Full time', '01', 5, 24), (2, 'Part time', '02', 0, 5) ON CONFLICT DO NOTHING;
+SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max("NOATypeID") FROM "tlkpNOAType")),
+       setval(pg_get_serial_sequence('"tlkpCertificateType"', 'TypeID'), (SELECT max("TypeID") FROM "tlkpCertificateType")),
+       setval(pg_get_serial_sequence('"tlkpFamilyMember"', 'FamilyMemberID'), (SELECT max("FamilyMemberID") FROM "tlkpFamilyMember")),
+       setval(pg_get_serial_sequence('"tlkpRateType"', 'RateTypeID'), (SELECT max("RateTypeID") FROM "tlkpRateType")),
+       setval(pg_get_serial_sequence('"tlkpCareTime"', 'CareTimeID'), (SELECT max("CareTimeID") FROM "tlkpCareTime"));

@@ -16,7 +16,7 @@ Friend Class AttendanceFeeData
     Public Sub New(Optional hours As Integer = 5)
         Dim ids = Row("WITH
              pt AS (INSERT INTO ""tlkpPaymentType"" (""PaymentType"",""PaymentTypeCode"",""ShowTSE"") VALUES ('Daily ' || @p0,'D',true) RETURNING ""PaymentTypeID""),
-             rt AS (INSERT INTO ""tlkpRateType"" (""RateType"",""RateTypeCode"") VALUES ('Daily ' || @p0,'D') RETURNING ""RateTypeID""),
+             rt AS (SELECT 2 AS ""RateTypeID""),
              prog AS (INSERT INTO ""tblProgram"" (""ProgramName"",""ProgramCode"",""Inactive"",""RMRDescriptionID"",""UseProviderRMR"") VALUES ('Program ' || @p0,'T',false,0,false) RETURNING ""ProgramID""),
              fam AS (INSERT INTO ""tblFamily"" (""PrimaryFirstName"",""PrimaryLastName"",""WaiveFee"",""Spanish"",""SingleParent"",""Paperless"",""DivisionID"",""SSNConsent"",""Certified"",""OnAid"",""NoLongerOnAid"",""TwoParent"",""SecondaryAddSMS"",""PrimaryAddSMS"")
                 VALUES ('Pat','Family ' || @p0,false,false,true,false,1,false,true,false,false,false,false,false) RETURNING ""FamilyID""),

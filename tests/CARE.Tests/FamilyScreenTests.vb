@@ -160,7 +160,6 @@ Public Class FamilyScreenTests
     ''' reason-for-action form (ZENROVEX approval) shown and saved, and the copy deleted (an audit log row).</summary>
     <Fact>
     Public Sub NoticeIsCreatedCopiedAndItsActionFormSaved()
-        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Noa" & TestData.UniqueText())
         Assert.Contains("name=""NOAText""", Site.GetPage("/CaseManagement/FamilyNOA/Add?familyID=" & id))
         Dim text = "Notice " & TestData.UniqueText()
@@ -192,8 +191,7 @@ Public Class FamilyScreenTests
     Public Sub NoticeKeepsItsChildrenSchedulesDocumentsAndCareHours()
         Dim data As New AttendanceFeeData(), text = "Template " & TestData.UniqueText(), document = "Doc " & TestData.UniqueText()
         Dim id = data.FamilyID.ToString(), noaPath = "/CaseManagement/FamilyNOA/"
-        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING;
-             UPDATE ""tblSchedule"" SET ""Memo"" = 'Mon-Fri 8-1' WHERE ""ScheduleID"" = " & data.ScheduleID & ";
+        Sql("UPDATE ""tblSchedule"" SET ""Memo"" = 'Mon-Fri 8-1' WHERE ""ScheduleID"" = " & data.ScheduleID & ";
              DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'CopyScheduleMemoTextToHoursTextForNewFamilyNOA';
              INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '1');
              INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
@@ -247,7 +245,6 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub ScheduleOutsideTheFamilysNeedIsReported()
         Dim data As New AttendanceFeeData()
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING")
         Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Working', 'W', false) RETURNING ""NeedStatusID""").ToString()
         Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & data.FamilyID, "FamilyID", data.FamilyID.ToString(), "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1",
                   "ServiceStartDate", "01/01/2025", "Name", "Work", "HasSchedule", "1", "EffectiveDate", "01/01/2025", "WeeklyHoursTotal", "32", "RowCount", "1", "Hours1", "8",
@@ -279,7 +276,6 @@ Public Class FamilyScreenTests
     ''' week schedule line.</summary>
     <Fact>
     Public Sub ServiceNeedIsCopiedWithItsNewSchedule()
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING")
         Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
         Dim id = AddFamily("Copy" & TestData.UniqueText()).ToString()
         Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Old job")
@@ -435,8 +431,7 @@ Public Class FamilyScreenTests
     ''' line; changed to a school need, then deleted.</summary>
     <Fact>
     Public Sub ServiceNeedIsSavedWithItsContactAndSchedule()
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING;
-             INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID"""))
         Dim id = AddFamily("Need" & TestData.UniqueText())
         Assert.Contains("name=""Employment"" value=""1""", Site.GetPage("/CaseManagement/FamilyServiceNeed/Add?parentId=" & id))
@@ -515,7 +510,6 @@ Public Class FamilyScreenTests
     ''' changed through the edit form, a line and then the schedule deleted.</summary>
     <Fact>
     Public Sub ServiceNeedScheduleLinesAreAddedChangedAndDeleted()
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A'), (2, 'Secondary', 'B'), (3, 'Child', 'C') ON CONFLICT DO NOTHING")
         Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('In school', 'S', false) RETURNING ""NeedStatusID"""))
         Dim id = AddFamily("Sched" & TestData.UniqueText())
         Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "School", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "College")
@@ -547,7 +541,6 @@ Public Class FamilyScreenTests
     ''' (the old division) with the transfer date, listed on the division history tab.</summary>
     <Fact>
     Public Sub DivisionChangeKeepsTheDivisionHistory()
-        Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'FamilyDivisionHistory'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('FamilyDivisionHistory', '1')")
         Dim division = CInt(Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Moved to', false, false) RETURNING ""DivisionID"""))
         Dim lastName = "Div" & TestData.UniqueText()
         Dim id = AddFamily(lastName)
@@ -561,7 +554,6 @@ Public Class FamilyScreenTests
     ''' <summary>An ST109 provider-vacancy referral under a notice: added (its phone kept as digits), changed and deleted.</summary>
     <Fact>
     Public Sub ST109ReferralIsAddedChangedAndDeleted()
-        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("St109" & TestData.UniqueText())
         Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", "ST109", "FamilyNOATypeID", "5")
         Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id).ToString()
@@ -606,8 +598,7 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub EListImportAddsTheFamilyWithItsIncomeEligibilityAndNeed()
         Dim code = TestData.UniqueText().Substring(0, 8)
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING;
-             INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"", ""IncomeSourceCode"") VALUES ('E-List wages', true, true, '" & code & "');
+        Sql("INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"", ""IncomeSourceCode"") VALUES ('E-List wages', true, true, '" & code & "');
              INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('E-List eligibility', '" & code & "');
              INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('E-List need', '" & code & "', false)")
         Dim lastName = "EL" & TestData.UniqueText()
@@ -646,7 +637,6 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub CaseNotesAreSearchedAndCopiedToAndFromAProviderLog()
         Dim id = AddFamily("Note" & TestData.UniqueText())
-        Sql("INSERT INTO ""tlkpFamilyNoteType"" (""FamilyNoteType"", ""FamilyNoteTypeCode"", ""Message"") SELECT 'General', '01', false WHERE NOT EXISTS (SELECT 1 FROM ""tlkpFamilyNoteType"" WHERE ""FamilyNoteTypeCode"" = '01')")
         Dim note = CInt(Sql("INSERT INTO ""tlnkFamilyNotes"" (""FamilyID"", ""NotesDate"", ""Notes"", ""FamilyNoteTypeID"", ""Viewed"") SELECT " & id & ", '2026-01-02', 'called about pay stubs', ""FamilyNoteTypeID"", false FROM ""tlkpFamilyNoteType"" WHERE ""FamilyNoteTypeCode"" = '01' LIMIT 1 RETURNING ""FamilyNotesID"""))
         Dim search = "/CaseManagement/FamilyCaseNote/ListContentBySearchQuery?parentId=" & id & "&query="
         Assert.Contains("called about pay stubs", Site.GetPage(search & "PAY,stubs"))
@@ -732,7 +722,6 @@ Public Class FamilyScreenTests
     ''' record's page, changed with its second line kept (posted under the line's own suffix from Edit), and deleted.</summary>
     <Fact>
     Public Sub IncomeIsAddedWithItsCalculationLinesChangedAndDeleted()
-        Sql("INSERT INTO ""tlkpFamilyMember"" (""FamilyMemberID"", ""FamilyMember"", ""FamilyMemberCode"") VALUES (1, 'Primary', 'A') ON CONFLICT DO NOTHING")
         Dim lastName = "Inc" & TestData.UniqueText()
         Dim id = AddFamily(lastName)
         Dim record = AddIncomeRecord(id, "2026-01-01", 100)
@@ -824,7 +813,6 @@ Public Class FamilyScreenTests
     ''' <summary>A notice opened from its tab's Show link (no Edit action) is changed through the form that page shows.</summary>
     <Fact>
     Public Sub NoticeIsChangedFromItsTabLink()
-        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (5, 'Test notice type') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Noa" & TestData.UniqueText())
         Dim text = "Notice " & TestData.UniqueText()
         Dim fields = {"FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", text, "FamilyNOATypeID", "5"}

@@ -116,8 +116,6 @@ Public Class PaymentScreenTests
         c.Post()
         Dim number = 5000 + CInt(c.Child) Mod 100000
         Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number}) RETURNING ""BankAccountID""")
-        PaymentCase.Scalar("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('CheckFormat', 'CheckStubFormat', 'PrintCheckNumber');
-            INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CheckFormat', '1'), ('CheckStubFormat', '0'), ('PrintCheckNumber', '1')")
 
         ' Print the voucher's check from the bank account's next number (the print form posts to the voucher report).
         Assert.Contains("Print checks", Site.GetPage(Area & "CheckRegister/PrintCheck"))
@@ -284,11 +282,6 @@ Friend Class PaymentCase
     End Function
 
     Private Const CaseSql As String = "
-INSERT INTO ""tlkpRateType"" (""RateTypeID"", ""RateType"") VALUES (1, 'Hourly'), (2, 'Daily'), (3, 'Weekly'), (4, 'Monthly') ON CONFLICT DO NOTHING;
-INSERT INTO ""tlkpCareTime"" (""CareTimeID"", ""CareTime"", ""HoursStart"", ""HoursStop"") VALUES (1, 'Full time', 5, 24), (2, 'Part time', 0, 5)
-    ON CONFLICT (""CareTimeID"") DO UPDATE SET ""HoursStart"" = excluded.""HoursStart"", ""HoursStop"" = excluded.""HoursStop"";
-SELECT setval(pg_get_serial_sequence('""tlkpRateType""', 'RateTypeID'), (SELECT max(""RateTypeID"") FROM ""tlkpRateType""));
-SELECT setval(pg_get_serial_sequence('""tlkpCareTime""', 'CareTimeID'), (SELECT max(""CareTimeID"") FROM ""tlkpCareTime""));
 INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES ('T{T}', false);
 INSERT INTO ""tlkpRMRDescription"" (""RMRDescription"") VALUES ('T{T}');
 INSERT INTO ""tlkpAgeBracket"" (""AgeBracket"", ""MinAge"", ""MaxAge"") VALUES ('T{T}', 0, 13);
@@ -297,9 +290,9 @@ INSERT INTO ""tlkpAgeGroup"" (""AgeGroup"", ""AgeGroupCode"") VALUES ('T{T}', 'T
 INSERT INTO ""tblProgram"" (""ProgramName"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"")
     SELECT 'T{T}', false, ""RMRDescriptionID"", false FROM ""tlkpRMRDescription"" WHERE ""RMRDescription"" = 'T{T}';
 INSERT INTO ""tlkpRegionalMarketRate"" (""RMRDescriptionID"", ""EffectiveDate"", ""ProviderTypeID"", ""AgeBracketID"", ""CareTimeID"", ""RateTypeID"", ""Rate"")
-    SELECT d.""RMRDescriptionID"", '2026-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", 1, 2, 45
-    FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b
-    WHERE d.""RMRDescription"" = 'T{T}' AND t.""ProviderType"" = 'T{T}' AND b.""AgeBracket"" = 'T{T}';
+    SELECT d.""RMRDescriptionID"", '2026-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", c.""CareTimeID"", r.""RateTypeID"", 45
+    FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b, ""tlkpCareTime"" c, ""tlkpRateType"" r
+    WHERE d.""RMRDescription"" = 'T{T}' AND t.""ProviderType"" = 'T{T}' AND b.""AgeBracket"" = 'T{T}' AND c.""CareTime"" = 'Full time' AND r.""RateType"" = 'Daily';
 INSERT INTO ""tblFamily"" (""FamilyID"", ""DivisionID"", ""PrimaryFirstName"", ""PrimaryLastName"", ""WaiveFee"", ""Spanish"", ""SingleParent"", ""Paperless"",
     ""SSNConsent"", ""Certified"", ""OnAid"", ""NoLongerOnAid"", ""TwoParent"", ""SecondaryAddSMS"", ""PrimaryAddSMS"")
     VALUES ({F}, 1, 'Pat', 'T{T}', false, false, false, false, false, false, false, false, false, false, false);
@@ -317,8 +310,8 @@ INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""Star
     SELECT {S}, {C}, {P}, '2026-10-01', true, true, true, false, false, false, false, false, false, false, false, now(), ""AgeGroupID"" FROM ""tlkpAgeGroup"" WHERE ""AgeGroup"" = 'T{T}';
 INSERT INTO ""tblScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""Variable"", ""Hours"", ""Evening"", ""Weekend"", ""RateTypeID"", ""FullTimeRate"", ""PartTimeRate"",
     ""FullTimeCoPay"", ""PartTimeCoPay"", ""ProgramID"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"")
-    SELECT {S}, t.""PaymentTypeID"", false, 8, false, false, 2, 50, 30, 5, 3, g.""ProgramID"", false, false, false, false, false
-    FROM ""tlkpPaymentType"" t, ""tblProgram"" g WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}';
+    SELECT {S}, t.""PaymentTypeID"", false, 8, false, false, r.""RateTypeID"", 50, 30, 5, 3, g.""ProgramID"", false, false, false, false, false
+    FROM ""tlkpPaymentType"" t, ""tblProgram"" g, ""tlkpRateType"" r WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}' AND r.""RateType"" = 'Daily';
 INSERT INTO ""tblAttendanceHistory"" (""ChildID"", ""ProviderID"", ""AttendanceDate"", ""TotalHours"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
     VALUES ({C}, {P}, '2026-10-05', 8, false, false, false, false), ({C}, {P}, '2026-10-06', 8, false, false, false, false), ({C}, {P}, '2026-10-07', 3, false, false, false, false);
 INSERT INTO ""tblFixedPayment"" (""ChildID"", ""ProviderID"", ""ProgramID"", ""Description"", ""Amount"", ""StartDate"", ""Recurrence"", ""PaymentTypeID"")

@@ -56,11 +56,6 @@ BEGIN
         "IncludeInProjection", "PayFamily", "Related", "SiblingDiscount", "PayActual", "PayEnrolled", "Premium", "SpecialNeedsRMRMultiplier")
     VALUES ((SELECT coalesce(max("CertificateScheduleID"), 0) + 1 FROM "tcertSchedule"), cert, sch, kid, prov, now(), true, true, false, false, false,
         false, false, false, false);
-    INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
-    SELECT (SELECT coalesce(max("OptionID"), 0) FROM "tlkpOption") + row_number() OVER (), o.n, o.v
-    FROM (VALUES ('801ASMI', '85'), ('CertificateFormat', '1'), ('ProviderNOAFormat', '0'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
-                 ('CertificateBarcode', 'False'), ('ReportTitle', '0'), ('CertificateHideScheduleStop', 'False')) o(n, v)
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" x WHERE x."OptionName" = o.n);
     INSERT INTO "tblFamilyIncomeFeeHistory" ("FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility",
         "InitialStateMedian") VALUES (fam, 1, '2026-01-01', 0, false, false, false);
     INSERT INTO "tblScheduleFee" ("ScheduleFeeID", "ScheduleID", "FeeDescription", "FeeAmount", "FeeDate", "AppliesTo", "Recurrence", "PaidByParent")

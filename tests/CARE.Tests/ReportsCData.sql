@@ -16,7 +16,7 @@ DECLARE
     sch int := (SELECT coalesce(max("ScheduleID"), 0) + 1 FROM "tblSchedule");
     prog int := (SELECT coalesce(max("ProgramID"), 0) + 1 FROM "tblProgram");
     cls int := (SELECT coalesce(max("ClassroomID"), 0) + 1 FROM "tblClassroom");
-    rt int := (SELECT coalesce(max("RateTypeID"), 0) + 1 FROM "tlkpRateType");
+    rt int := 1;
     pt int := (SELECT coalesce(max("PaymentTypeID"), 0) + 1 FROM "tlkpPaymentType");
     ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
     ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
@@ -51,7 +51,6 @@ BEGIN
     INSERT INTO "tblChild" ("FamilyID", "ChildID", "FirstName", "LastName", "BirthDate", "FirstEnrolled", "ConcurrentCare", "LOA",
         "FosterChild", "GuardianChild", "Exclude9600", "CD9608OnFile", "EntryDate", "ExcludeFromFoodProgram")
     VALUES (fam, kid, 'Kim', 'Kid__T__', '2022-03-01', '2026-01-01', false, false, false, false, false, false, now(), false);
-    INSERT INTO "tlkpRateType" ("RateTypeID", "RateType", "RateTypeCode") VALUES (rt, 'Hourly __T__', 'H');
     INSERT INTO "tlkpPaymentType" ("PaymentTypeID", "PaymentType", "PaymentTypeCode", "ShowTSE") VALUES (pt, 'Care __T__', 'C__T__', true);
     INSERT INTO "tblSchedule" ("ScheduleID", "ChildID", "ProviderID", "ClassroomID", "StartDate", "StopDate", "WeeklyHoursRegular",
         "PrimaryProvider", "IncludeInProjection", "IncludeInFamilyFee", "PayFamily", "Related", "SiblingDiscount", "PayActual",

@@ -241,6 +241,11 @@ Public Class ReportsCTests
         ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
+        ' A header posted for another division is kept under that division, not under the next number of the table.
+        Dim other = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""Division"", ""DivisionCode"", ""ReferenceNumberRequired"", ""Inactive"") " &
+                        "SELECT max(""DivisionID"") + 7, 'Div " & T & "', 'D" & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""").ToString()
+        Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & other, "CenterName", "Other " & T, "Address", "6 Elm", "City", "Town", "ZipCode", "95000", "PhoneNumber", "")
+        Assert.Equal("Other " & T, Sql("SELECT ""CenterName"" FROM ""tblFoodProgramApplicationReport_Header"" WHERE ""DivisionID"" = " & other))
     End Sub
     <Fact>
     Public Sub J156_FeeStatementStandardLayout()
@@ -251,13 +256,13 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J160_FamilyNoticesOfAction()
         Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
-        ' The approval in the default staff layout: the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
-        AssertPdf(Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()), "[X] Services Approved to Begin:", "Pat Fam" & T,
+        ' The approval in the staff layout (ZENROVEX 4): the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "4", Function() Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())), "[X] Services Approved to Begin:", "Pat Fam" & T,
                   "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
         ' With the fee projection on, the twelve months from the effective month (March 2026) and the family's projected fee in each.
         Sql("INSERT INTO ""tblFamilyFeeProjectionResult"" (""FamilyID"", ""ChildID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"") " &
             "VALUES (" & Fam & ", " & Kid & ", '2026-03-02', '2026-03-06', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-06', '2026-04-10', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-13', '2026-04-17', 1, 1, 1, 2.5, 5, 12.5)")
-        AssertPdf(WithOption("EnableNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())),
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "4", Function() WithOption("EnableNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()))),
                   "Mar 2026", "Feb 2027", "20.00", "32.50", "0.00")
         ' The same under the state layout (notice type 5) with its own option.
         Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 5 WHERE ""FamilyNOAID"" = " & noa)

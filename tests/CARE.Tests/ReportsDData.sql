@@ -89,9 +89,4 @@ BEGIN
                               10::smallint, 1::smallint, false, false, false, 1);
     INSERT INTO "tlkpProviderRequiredDocument" ("ProviderRequiredDocumentCode", "ProviderRequiredDocument") VALUES ('W9', 'W-9 __T__') RETURNING "ProviderRequiredDocumentID" INTO id2;
     INSERT INTO "tlnkProviderNOARequiredDocument" ("CertificateID", "ProviderRequiredDocumentID") VALUES (id, id2);
-    INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
-    SELECT (SELECT coalesce(max("OptionID"), 0) FROM "tlkpOption") + row_number() OVER (), o.n, o.v
-    FROM (VALUES ('CertificateFormat', '1'), ('ProviderNOAFormat', '0'), ('RateExceedsRMR', 'False'), ('NonZeroCoPay', 'False'),
-                 ('CertificateBarcode', 'False'), ('ReportTitle', '0'), ('CertificateHideScheduleStop', 'False')) o(n, v)
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" x WHERE x."OptionName" = o.n);
 END $$;

@@ -16,7 +16,7 @@ DECLARE
     rt int; ct int; ab int; ptp int; rmr int; rb int; rbd int; dd int; grp int; o1 int; o2 int; usr int;
     sd int := (SELECT coalesce(max("SchoolDistrictID"), 0) + 1 FROM "tlkpSchoolDistrict");
 BEGIN
-    INSERT INTO "tlkpRateType" ("RateType") VALUES ('Monthly __T__') RETURNING "RateTypeID" INTO rt;
+    rt := 4;
     INSERT INTO "tlkpCareTime" ("CareTime") VALUES ('Full __T__') RETURNING "CareTimeID" INTO ct;
     -- Age brackets and family statuses have one-byte keys: the tests share one of each.
     SELECT "AgeBracketId" INTO ab FROM "tlkpAgeBracket" WHERE "AgeBracket" = 'Toddler E';

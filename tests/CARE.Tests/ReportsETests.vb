@@ -189,11 +189,11 @@ Public Class ReportsETests
     Public Sub J228_SignInSheetLayoutsOfTheSystemOption()
         Dim criteria = "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"
         For Each layout In {"1|Kid{T}, Kim|Pickup Time", "2|Kid{T}, Kim|Pat Fam{T}|Mon 2/2"}
-            Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'SignInSheetFormat', '" & layout.Split("|"c)(0) & "' FROM ""tlkpOption""")
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & layout.Split("|"c)(0) & "' WHERE ""OptionName"" = 'SignInSheetFormat'")
             Try
                 AssertPdf(Report("/Reports/SignInSheetReport/DisplayReport", criteria), layout.Substring(2))
             Finally
-                Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'SignInSheetFormat'")
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'SignInSheetFormat'")
             End Try
         Next
     End Sub
@@ -203,11 +203,11 @@ Public Class ReportsETests
         ' Without an AP ID the provider's unexported garnishment line is an export error: the JSON check says so when the option asks.
         Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
         AssertPdf(Report("/Reports/VoucherReport/PrintVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"), "Provider {T}|7004|No AP ID")
-        Sql("INSERT INTO ""tlkpOption"" (""OptionID"", ""OptionName"", ""OptionValue"") SELECT max(""OptionID"") + 1, 'PreExportErrorReport', '1' FROM ""tlkpOption""")
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreExportErrorReport'")
         Try
             Assert.Contains("""error"":true", Report("/Reports/VoucherReport/CheckVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"))
         Finally
-            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'PreExportErrorReport'")
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = 'False' WHERE ""OptionName"" = 'PreExportErrorReport'")
         End Try
         AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
                          "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
