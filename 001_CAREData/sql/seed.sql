@@ -628,3 +628,9 @@ SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max(
        setval(pg_get_serial_sequence('"tlkpFamilyMember"', 'FamilyMemberID'), (SELECT max("FamilyMemberID") FROM "tlkpFamilyMember")),
        setval(pg_get_serial_sequence('"tlkpRateType"', 'RateTypeID'), (SELECT max("RateTypeID") FROM "tlkpRateType")),
        setval(pg_get_serial_sequence('"tlkpCareTime"', 'CareTimeID'), (SELECT max("CareTimeID") FROM "tlkpCareTime"));
+-- Issue 27 case 9: the schedule's age-bracket notification option (ScheduleRepository.CheckAgeBracket; 0: off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'ScheduleAgeBracket', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'ScheduleAgeBracket');
+-- procs (issue 28 case 9, spCalc_MOT): the MOT calculation switch that the family fee projection reads (off).
+INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
+    SELECT 'EnableMOTCalculation', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'EnableMOTCalculation');
