@@ -208,7 +208,6 @@ Public Class FamilyScreenTests
     ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
     <Fact>
     Public Sub NoticePageOffersItsSchedulesActionFormsAndReferrals()
-        Sql("INSERT INTO ""tlkpNOAType"" (""NOATypeID"", ""NOAType"") VALUES (2, 'Subsidy notice') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Ref" & TestData.UniqueText()), format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'").ToString()
         Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
         Try
