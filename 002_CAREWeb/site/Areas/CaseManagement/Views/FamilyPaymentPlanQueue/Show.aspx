@@ -9,8 +9,8 @@
         Html.RenderPartial("_Fields", Model, fields)
     %>
     <% If Model IsNot Nothing AndAlso Model.ID <> 0 Then %>
-    <form method="post" action="<%= Url.Action("Post", New With {.QueueID = Model.ID}) %>"><input type="submit" value="Post" /></form>
-    <form method="post" action="<%= Url.Action("Delete", New With {.id = Model.ID, .parentId = ViewData("parentId")}) %>"><input type="submit" value="Delete" /></form>
+    <form data-call method="post" action="<%= Url.Action("Post", New With {.QueueID = Model.ID}) %>"><input type="submit" value="Post" /></form>
+    <form data-call method="post" action="<%= Url.Action("Delete", New With {.id = Model.ID, .parentId = ViewData("parentId")}) %>"><input type="submit" value="Delete" /></form>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>
