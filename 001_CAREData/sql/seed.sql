@@ -550,3 +550,7 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
 -- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');
+-- fkeys (issue 25, case 4: foreign keys): NOA type 6, the family letter that the NOA report prints
+-- (FamilyNOAReportController), so that a letter's notice names a type that exists.
+INSERT INTO "tlkpNOAType" ("NOATypeID", "NOAType") VALUES (6, 'Family Letter') ON CONFLICT DO NOTHING;
+SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max("NOATypeID") FROM "tlkpNOAType"));

@@ -22,8 +22,9 @@ Friend Class AttendanceFeeData
                 VALUES ('Pat','Family ' || @p0,false,false,true,false,1,false,true,false,false,false,false,false) RETURNING ""FamilyID""),
              ch AS (INSERT INTO ""tblChild"" (""FamilyID"",""FirstName"",""LastName"",""BirthDate"",""ConcurrentCare"",""LOA"",""FosterChild"",""GuardianChild"",""Exclude9600"",""CD9608OnFile"",""EntryDate"",""ExcludeFromFoodProgram"")
                 SELECT ""FamilyID"",'Kim','Child ' || @p0,'2021-05-01',false,false,false,false,false,false,now(),false FROM fam RETURNING ""ChildID""),
+             rmr AS (INSERT INTO ""tlkpRMRDescription"" (""RMRDescription"") VALUES ('RMR ' || @p0) RETURNING ""RMRDescriptionID""),
              pv AS (INSERT INTO ""tblProvider"" (""ProviderName"",""ProviderCategory"",""HoldPayments"",""AbsenceCharge"",""FCCNetwork"",""Relative"",""Denied"",""SpanishSpeaking"",""Paperless"",""TrustlineApproval"",""AgencyOwnedCenter"",""Purge"",""ICReport"",""RMRDescriptionID"",""LimitPrograms"",""InitialSave"")
-                VALUES ('Provider ' || @p0,1,false,true,false,false,false,false,false,false,false,false,false,0,0,true) RETURNING ""ProviderID""),
+                SELECT 'Provider ' || @p0,1,false,true,false,false,false,false,false,false,false,false,false,rmr.""RMRDescriptionID"",0,true FROM rmr RETURNING ""ProviderID""),
              sc AS (INSERT INTO ""tblSchedule"" (""ChildID"",""ProviderID"",""StartDate"",""StopDate"",""PrimaryProvider"",""IncludeInProjection"",""IncludeInFamilyFee"",""PayFamily"",""Related"",""SiblingDiscount"",""PayActual"",""PayEnrolled"",""Premium"",""SpecialNeedsRMRMultiplier"",""UseCurrentDate"",""EntryDate"",""AgeGroupID"")
                 SELECT ch.""ChildID"",pv.""ProviderID"",'2025-03-01','2025-03-31',true,true,true,false,false,false,false,true,false,false,false,now(),0 FROM ch, pv RETURNING ""ScheduleID""),
              sd AS (INSERT INTO ""tblScheduleDetail"" (""ScheduleID"",""PaymentTypeID"",""Variable"",""StartTime"",""StopTime"",""Hours"",""Evening"",""Weekend"",""RateTypeID"",""FullTimeRate"",""PartTimeRate"",""ProgramID"",""Breakfast"",""Lunch"",""Snack"",""Dinner"",""FixedFee"")

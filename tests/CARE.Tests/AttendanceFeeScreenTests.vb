@@ -93,7 +93,8 @@ Public Class AttendanceFeeScreenTests
     Public Sub J079_ASheetStatusIsLoggedWithAControlNumberAndFoundBySearch()
         Dim d As New AttendanceFeeData
         Dim sheet = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tblTimeSheet"" (""ChildID"",""ProviderID"",""StartDate"",""StopDate"",""DateCreated"",""UserID"") VALUES (@p0,@p1,'2025-03-01','2025-03-31',now(),1) RETURNING ""TimeSheetID""", d.ChildID, d.ProviderID))
-        Dim page = Site.Post("/AttendanceTracking/AttendanceSheetStatusEntry/Create", "AttendanceSheetID", sheet, "AttendanceSheetStatusID", "1", "StatusDate", "03/05/2025", "ControlNumber", "4711")
+        Dim status = AttendanceFeeData.Scalar("INSERT INTO ""tlkpTimeSheetStatus"" (""TimeSheetStatus"",""TimeSheetStatusCode"",""TimeSheetStatusInactive"") VALUES ('Received','R',false) RETURNING ""TimeSheetStatusID""").ToString()
+        Dim page = Site.Post("/AttendanceTracking/AttendanceSheetStatusEntry/Create", "AttendanceSheetID", sheet, "AttendanceSheetStatusID", status, "StatusDate", "03/05/2025", "ControlNumber", "4711")
         Assert.Contains($"for sheet {sheet} on 3/5/2025", page)
         Assert.Equal(4711, CInt(AttendanceFeeData.Scalar("SELECT ""ControlNumber"" FROM ""tblTimeSheet"" WHERE ""TimeSheetID"" = @p0", sheet)))
         Assert.Contains($"<td>{sheet}</td>", Site.GetPage($"/AttendanceTracking/AttendanceSheetStatusEntry/Search?ChildID={d.ChildID}&Month=3&Year=2025"))
@@ -231,7 +232,7 @@ Public Class AttendanceFeeCalculationTests
         AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => '2025-04-01', ""criStopDate"" => '2025-04-30', ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1), ""spAR_InsertLedger""(""criFamilyID"" => @p0, ""criInvoiceDate"" => '2025-05-01')", d.FamilyID)
         Dim april = CInt(AttendanceFeeData.Scalar("SELECT max(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(172D, d.Balance()) ' 84 for March, 22 April weekdays at 4
-        AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', 1, NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
+        AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', (SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = 'P'), NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
         Dim applied = AttendanceFeeData.Row("SELECT sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p1), sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p2) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0", d.FamilyID, march, april)
         Assert.Equal({84D, 16D}, {CDec(applied(0)), CDec(applied(1))})
         Assert.Equal(0D, CDec(AttendanceFeeData.Scalar("SELECT * FROM ""sfrmCashReceiptEntry_TransactionAmountRemaining""(@p0, @p1, 100)", d.FamilyID, "R" & d.FamilyID)))

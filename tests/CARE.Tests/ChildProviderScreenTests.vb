@@ -227,6 +227,7 @@ Public Class ChildProviderScreenTests
                 For Each market In db.RegionalMarketRates.Where(Function(r) r.RMRDescriptionID = descriptionID).ToList()
                     db.RegionalMarketRates.DeleteObject(market)
                 Next
+                db.SaveChanges()
                 db.AgeBrackets.DeleteObject(db.AgeBrackets.Single(Function(b) b.ID = bracketID))
                 db.CareTimes.DeleteObject(db.CareTimes.Single(Function(c) c.ID = careTimeID))
                 db.SaveChanges()
@@ -240,18 +241,18 @@ Public Class ChildProviderScreenTests
     ''' </summary>
     <Theory>
     <InlineData("/CaseManagement/ChildLOA/Add?parentId={c}", "Child/LOA/{c}", "ChildID={c}|StartDate=01/01/2027|StopDate=01/10/2027|Memo={u}")>
-    <InlineData("/CaseManagement/Child/{c}/NoCareReason/Add", "Child/NoCareReason/{c}", "ChildID={c}|StartDate=01/01/2027|Memo={u}")>
-    <InlineData("/CaseManagement/Child/{c}/Status/Add", "Child/Status/{c}", "ChildID={c}|StatusStartDate=01/01/2027|StatusMemo={u}")>
+    <InlineData("/CaseManagement/Child/{c}/NoCareReason/Add", "Child/NoCareReason/{c}", "ChildID={c}|StartDate=01/01/2027|Memo={u}|NoCareReasonID={nr}")>
+    <InlineData("/CaseManagement/Child/{c}/Status/Add", "Child/Status/{c}", "ChildID={c}|StatusStartDate=01/01/2027|StatusMemo={u}|StatusID={cs}")>
     <InlineData("/CaseManagement/ChildEmergencyContact/Add?parentId={c}", "Child/EmergencyContactInfo/{c}", "ChildID={c}|Name={u}|PhoneNumber=5551112222")>
     <InlineData("/CaseManagement/Provider/{p}/Classroom/Add", "Provider/Classroom/{p}", "ProviderID={p}|Name={u}|MaximumEnrollment=10")>
     <InlineData("/CaseManagement/Provider/{p}/ATSLogin/Add", "Provider/ATSLogins/{p}", "ProviderID={p}|Login={u}|Password=pw|FirstName=Pat|LastName=Login")>
     <InlineData("/CaseManagement/Provider/{p}/GAIN/Add", "Provider/GAIN/{p}", "ProviderID={p}|GAINNumber={u}")>
-    <InlineData("/CaseManagement/Provider/{p}/Status/Add", "Provider/Status/{p}", "ProviderID={p}|StatusStartDate=01/01/2027|StatusMemo={u}")>
+    <InlineData("/CaseManagement/Provider/{p}/Status/Add", "Provider/Status/{p}", "ProviderID={p}|StatusStartDate=01/01/2027|StatusMemo={u}|StatusID={ps}")>
     <InlineData("/CaseManagement/Provider/{p}/LogNotes/Add", "Provider/LogNotes/{p}", "ProviderID={p}|LogDate=01/01/2027|LogNotes={u}")>
     <InlineData("/CaseManagement/ProviderPaymentAlert/Add?parentId={p}", "Provider/PaymentAlert/{p}", "ProviderID={p}|StartDate=01/01/2027|Description={u}")>
-    <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}")>
-    <InlineData("/CaseManagement/Child/{c}/FixedPayment/Add", "Child/FixedPayment/{c}", "ChildID={c}|StartDate=01/01/2027|ProgramID={g}|Amount=10|Description={u}")>
-    <InlineData("/CaseManagement/ProviderContact/Add?parentId={p}", "Provider/Contact/{p}", "ProviderID={p}|Detail={d}")>
+    <InlineData("/CaseManagement/Schedule/{s}/OtherRates/Add", "Schedule/OtherRates/{s}", "ScheduleID={s}|Rate=10|Description={u}|CareTimeID={care}|PaymentTypeID={pay}|RateTypeID={rate}")>
+    <InlineData("/CaseManagement/Child/{c}/FixedPayment/Add", "Child/FixedPayment/{c}", "ChildID={c}|StartDate=01/01/2027|ProgramID={g}|Amount=10|Description={u}|ProviderID={p}")>
+    <InlineData("/CaseManagement/ProviderContact/Add?parentId={p}", "Provider/Contact/{p}", "ProviderID={p}|Detail={d}|ContactTypeID={ct}")>
     <InlineData("/CaseManagement/ProviderDirectDepositNotification/Add?parentId={p}", "Provider/DirectDeposit/{p}", "ProviderID={p}|PaymentStartDate=01/01/2027|PaymentStopDate=01/31/2027|DetailDescription1={u}")>
     Public Sub SubScreenAddsARowThatItsTabLists(addPath As String, tab As String, fields As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -262,6 +263,15 @@ Public Class ChildProviderScreenTests
         Dim programID = ChildProviderData.NewProgram()
         Dim fill = Function(text As String) text.Replace("{c}", childID.ToString()).Replace("{p}", providerID.ToString()).Replace("{s}", scheduleID.ToString()) _
                                                 .Replace("{g}", programID.ToString()).Replace("{d}", digits).Replace("{u}", unique)
+        ' The lookup rows the rows name (a user picks them from the form's lists).
+        For Each lookup In {({"{nr}", "INSERT INTO ""tlkpNoCareReason"" (""NoCareReason"") VALUES ('Reason') RETURNING ""NoCareReasonID"""}),
+                            ({"{cs}", "INSERT INTO ""tlkpChildStatus"" (""ChildStatus"", ""ChildStatusRedFlag"", ""ChildStatusInactive"") VALUES ('Status', false, false) RETURNING ""ChildStatusID"""}),
+                            ({"{ps}", "INSERT INTO ""tlkpProviderStatus"" (""ProviderStatus"", ""ProviderStatusRedFlag"", ""ProviderStatusInactive"") VALUES ('Status', false, false) RETURNING ""ProviderStatusID"""}),
+                            ({"{ct}", "INSERT INTO ""tlkpCommunicationType"" (""CommType"") VALUES ('Phone') RETURNING ""CommTypeID"""}),
+                            ({"{care}", "SELECT min(""CareTimeID"") FROM ""tlkpCareTime"""}), ({"{pay}", "SELECT min(""PaymentTypeID"") FROM ""tlkpPaymentType"""}),
+                            ({"{rate}", "SELECT min(""RateTypeID"") FROM ""tlkpRateType"""})}
+            If fields.Contains(lookup(0)) Then fields = fields.Replace(lookup(0), AttendanceFeeData.Scalar(lookup(1)).ToString())
+        Next
         Dim form = Site.GetPage(fill(addPath))
         Dim action = Net.WebUtility.HtmlDecode(Regex.Match(form, "<form method=""post"" action=""([^""]+)"">").Groups(1).Value)
         Assert.NotEqual("", action)
@@ -419,10 +429,12 @@ Public Class ChildProviderScreenTests
         Dim id = CInt(Regex.Match(shown, "Garnishments/Edit/(\d+)").Groups(1).Value)
         fields(3) = "2" : fields(5) = "40"
         Assert.Contains("$40.00", Site.Post(path & "Update/" & id, fields))
+        Dim paid = New AttendanceFeeData()
         AttendanceFeeData.Execute("INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"",
             ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"",
-            ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"") VALUES ('1990-01-01', 0, 0, 0, @p0, @p1, '1990-01-01', '1990-01-01', 0, 0, 0, 25, 1, 25, false, 1, false, false, false, 0,
-            false, false, false, false)", providerID, id)
+            ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"") SELECT '1990-01-01', 0, 0, ""ProgramID"", @p0, @p1, '1990-01-01', '1990-01-01', ""PaymentTypeID"", ""RateTypeID"",
+            (SELECT min(""CareTimeID"") FROM ""tlkpCareTime""), 25, 1, 25, false, 1, false, false, false, 0, false, false, false, false FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = @p2",
+            providerID, id, paid.ScheduleID)
         Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
     End Sub
 

@@ -196,8 +196,9 @@ Public Class FamilyScreenTests
              UPDATE ""tblSchedule"" SET ""Memo"" = 'Mon-Fri 8-1' WHERE ""ScheduleID"" = " & data.ScheduleID & ";
              DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'CopyScheduleMemoTextToHoursTextForNewFamilyNOA';
              INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '1');
+             WITH c AS (INSERT INTO ""tlkpNOACategory"" (""NOACategory"") VALUES ('Approval') RETURNING ""NOACategoryID"")
              INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
-             VALUES (5, 0, 'Approval', '" & text & "', false, false, true, false, false, false, false, false, false, false, false, false, false, false)")
+             SELECT 5, ""NOACategoryID"", 'Approval', '" & text & "', false, false, true, false, false, false, false, false, false, false, false, false, false, false FROM c")
         Site.Post(noaPath & "Create", "FamilyID", id, "NOADate", "03/01/2025", "EffectiveDate", "03/15/2025", "AppealDate", "03/20/2025", "NOAText", "Kids", "FamilyNOATypeID", "5")
         Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id).ToString(), keys = "?parentID=" & id & "&id=" & noa
         Dim row = Regex.Match(Site.GetPage(noaPath & "ChildrenSelector" & keys), "name=""FamilyNOAChildproviderid"" value=""(\d+)""").Groups(1).Value
@@ -652,7 +653,7 @@ Public Class FamilyScreenTests
         Assert.Contains("called about pay stubs", Site.GetPage(search & "PAY,stubs"))
         Assert.DoesNotContain("called about pay stubs", Site.GetPage(search & "stubs,visit"))
 
-        Dim provider = CInt(Sql("SELECT ""spGetNextID""('ProviderID')"))
+        Dim provider = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Dim copied = Regex.Match(Site.GetPage("/CaseManagement/FamilyCaseNote/CopyToProviderLogNotes?ID=" & note & "&ProviderID=" & provider & "&LogDate=01/05/2026&LogNotes=copied"), """result"":(\d+)").Groups(1).Value
         Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")

@@ -10,7 +10,7 @@ DECLARE
     fam int := "spGetNextID"('FamilyID');
     kid int := "spGetNextID"('ChildID');
     sch int := "spGetNextID"('ScheduleID');
-    prog int; cls int; spec int; att int; att2 int; abt int; tt int; tt2 int; pm int; pt int; ar int; ts int; tss int;
+    prog int; cls int; spec int; rmr int; rt int; ct int; ali int; ala int; att int; att2 int; abt int; tt int; tt2 int; pm int; pt int; ar int; ts int; tss int;
 BEGIN
     -- Provider, family, child and schedule keys come from counters, identities and the highest key alike (the screens
     -- and the other tests use all three): each key is past all of them, and the counters and identities go on past it.
@@ -24,11 +24,12 @@ BEGIN
     WHERE "Name" IN ('ProviderID', 'FamilyID', 'ChildID', 'ScheduleID');
     INSERT INTO "tblProgram" ("ProgramName", "ProgramCode", "Inactive", "RMRDescriptionID", "UseProviderRMR")
     VALUES ('Program __T__', 'P__T__', false, 0, false) RETURNING "ProgramID" INTO prog;
+    INSERT INTO "tlkpRMRDescription" ("RMRDescription") VALUES ('RMR __T__') RETURNING "RMRDescriptionID" INTO rmr;
     INSERT INTO "tblProvider" ("ProviderID", "ProviderName", "PayeeName", "TaxID", "ProviderAPID", "Address1", "City", "State", "ZipCode",
         "ProviderCategory", "HoldPayments", "AbsenceCharge", "FCCNetwork", "Relative", "Denied", "SpanishSpeaking", "Paperless",
         "TrustlineApproval", "AgencyOwnedCenter", "Purge", "ICReport", "RMRDescriptionID", "LimitPrograms", "InitialSave")
     VALUES (prov, 'Provider __T__', 'Payee __T__', '99-__T__', 'AP__T__', '1 Main St', 'Town__T__', 'CA', '95000',
-        1, false, false, false, false, false, false, false, false, false, false, false, 0, 0, false);
+        1, false, false, false, false, false, false, false, false, false, false, false, rmr, 0, false);
     INSERT INTO "tblClassroom" ("ProviderID", "ClassName", "MentalHealthCare") VALUES (prov, 'Room __T__', false) RETURNING "ClassroomID" INTO cls;
     INSERT INTO "tlkpSpecialist" ("FirstName", "LastName", "Active") VALUES ('Sam', 'Spec__T__', true) RETURNING "SpecialistID" INTO spec;
     INSERT INTO "tblFamily" ("FamilyID", "PrimaryFirstName", "PrimaryLastName", "DivisionID", "CertStartDate", "CertStopDate",
@@ -61,10 +62,12 @@ BEGIN
     VALUES (kid, prov, cls, '2026-02-03', 5, pt, false, true, false, false) RETURNING "AttendanceID" INTO att2;
     INSERT INTO "tblAttendanceDetail" ("AttendanceID", "TimeIn", "TimeOut", "Hours", "ProgramID", "ClassroomID", "ManualEntry")
     VALUES (att, '2026-02-02 08:00', '2026-02-02 16:00', 8, prog, cls, false), (att2, '2026-02-03 08:00', '2026-02-03 13:00', 5, prog, cls, true);
+    INSERT INTO "tlkpRateType" ("RateType") VALUES ('Rate __T__') RETURNING "RateTypeID" INTO rt;
+    INSERT INTO "tlkpCareTime" ("CareTime") VALUES ('Care __T__') RETURNING "CareTimeID" INTO ct;
     INSERT INTO "tblAPLedger" ("LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
         "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
         "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "ControlNumber", "WarrantNumber")
-    VALUES ('2026-03-05', '2026-03-06', 1, 7001, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, 0, 0, 617.28, 2, 1234.56,
+    VALUES ('2026-03-05', '2026-03-06', 1, 7001, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, rt, ct, 617.28, 2, 1234.56,
         false, 1, false, true, false, 0, false, false, false, false, 'CN__T__', '5001');
     INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Fee __T__', 'F', false) RETURNING "TransactionTypeID" INTO tt;
     INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Payment __T__', 'P', true) RETURNING "TransactionTypeID" INTO tt2;
@@ -89,8 +92,11 @@ BEGIN
     VALUES (ts, tss, '2026-03-01', 1, 880000 + ts);
     INSERT INTO "tlkpBankAccount" ("BankAccountCode", "Description", "BankAccountNumber", "NextCheckNumber") VALUES ('BK__T__', 'Bank __T__', '555__T__', 5002);
     INSERT INTO "tlkpBillingCategory" ("BillingCategory", "BillingCategoryCode") VALUES ('Billing __T__', 'BC__T__');
+    INSERT INTO "tlkpAuditLogCategory" ("AuditLogCategory") VALUES ('Category __T__') RETURNING "AuditLogCategoryID" INTO ali;
+    INSERT INTO "tlkpAuditLogItem" ("AuditLogCategoryID", "AuditLogItem") VALUES (ali, 'Item __T__') RETURNING "AuditLogItemID" INTO ali;
+    INSERT INTO "tlkpAuditLogAction" ("AuditLogAction") VALUES ('Action __T__') RETURNING "AuditLogActionID" INTO ala;
     INSERT INTO "tblAuditLog" ("UserID", "AuditLogDate", "AuditLogItemID", "AuditLogActionID", "FamilyID", "FamilyFirstName",
         "FamilyLastName", "ChildID", "ProviderID", "ProviderName", "AuditLogDetail")
-    VALUES (1, '2026-02-02 10:00', 0, 0, fam, 'Pat', 'Fam__T__', kid, prov,
+    VALUES (1, '2026-02-02 10:00', ali, ala, fam, 'Pat', 'Fam__T__', kid, prov,
         'Provider __T__', 'Changed __T__');
 END $$;

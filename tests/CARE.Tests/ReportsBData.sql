@@ -19,6 +19,7 @@ DECLARE
     chk int := (SELECT coalesce(max("CheckID"), 0) + 1 FROM "tblCheck");
     cert int := (SELECT coalesce(max("CertificateID"), 0) + 1 FROM "tcertCertificate");
     nt int := (SELECT coalesce(max("FamilyNoteTypeID"), 0) + 1 FROM "tlkpFamilyNoteType");
+    comm int;
 BEGIN
     INSERT INTO "tlkpCertificateStatus" ("CertificateStatusID", "CertificateStatus", "CertificateStatusCode") VALUES (cst, 'Mailed __T__', 'M');
     UPDATE "tblSchedule" SET "CertificateStatusID" = cst WHERE "ScheduleID" = sch;
@@ -30,9 +31,10 @@ BEGIN
     VALUES ((SELECT coalesce(max("FamilyNotesID"), 0) + 1 FROM "tlnkFamilyNotes"), fam, '2026-02-05', 'Called about __T__', 1, now(), nt, false);
     INSERT INTO "tlnkFamilyST101" ("FamilyST101ID", "FamilyID", "ST101Date", "EnhancedReferralDate")
     VALUES ((SELECT coalesce(max("FamilyST101ID"), 0) + 1 FROM "tlnkFamilyST101"), fam, '2026-02-01', '2026-02-10');
+    INSERT INTO "tlkpCommunicationType" ("CommType") VALUES ('Phone __T__') RETURNING "CommTypeID" INTO comm;
     INSERT INTO "tlnkChildEmergencyContact" ("ChildEmergencyContactID", "ChildID", "CommTypeID", "ContactName", "PhoneNumber", "HomePhoneNumber",
         "CellPhoneNumber", "Relationship", "AddSMS", "CellPhoneAddSMS", "HomePhoneAddSMS")
-    VALUES ((SELECT coalesce(max("ChildEmergencyContactID"), 0) + 1 FROM "tlnkChildEmergencyContact"), kid, 1, 'Grandma __T__', '555-0133',
+    VALUES ((SELECT coalesce(max("ChildEmergencyContactID"), 0) + 1 FROM "tlnkChildEmergencyContact"), kid, comm, 'Grandma __T__', '555-0133',
         '555-0144', '555-0155', 'Grandmother', false, false, false);
     INSERT INTO "tlkpComplianceTask" ("ComplianceTaskID", "ComplianceTask", "Family", "Provider", "Schedule", "ComplianceTaskCode")
     VALUES (task, 'Recertify __T__', true, false, false, 'R');
@@ -46,7 +48,8 @@ BEGIN
         ct, 150, prog, ct + 1, 95.25, -54.75, 1);
     INSERT INTO "tblFamilyFeeResult" ("ResultID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID",
         "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "UserID")
-    VALUES ((SELECT coalesce(max("ResultID"), 0) + 1 FROM "tblFamilyFeeResult"), fam, kid, prog, sch, prov, '2026-01-15', '2026-01-31', 0, 0, ct, 75, 1, 75, 1);
+    VALUES ((SELECT coalesce(max("ResultID"), 0) + 1 FROM "tblFamilyFeeResult"), fam, kid, prog, sch, prov, '2026-01-15', '2026-01-31',
+        (SELECT "PaymentTypeID" FROM "tblScheduleDetail" WHERE "ScheduleID" = sch LIMIT 1), 0, ct, 75, 1, 75, 1);
     INSERT INTO "tblCheck" ("CheckID", "CheckNumber", "BankAccountID", "CheckDate", "CheckPrintedDate", "DirectDeposit", "Void", "Reconciled")
     VALUES (chk, 70000 + chk, 0, '2026-03-06', '2026-03-06', false, false, true);
     UPDATE "tblAPLedger" SET "CheckID" = chk WHERE "ProviderID" = prov;

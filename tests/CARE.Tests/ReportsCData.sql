@@ -26,6 +26,7 @@ DECLARE
     grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
     fst int := (SELECT coalesce(max("FoodProgramEligibilityStatusID"), 0) FROM "tlkpFoodProgramEligibilityStatus");
     fpe int := (SELECT coalesce(max("FoodProgramEligibilityID"), 0) FROM "tlkpFoodProgramEligibility");
+    rmr int; ct int; tt int; cat int;
 BEGIN
     INSERT INTO "tlkpGroup" ("GroupID", "GroupName", "DisplayLicenseExpirationNotice") VALUES (grp, 'Group __T__', false);
     INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
@@ -37,11 +38,12 @@ BEGIN
     VALUES (prog, 'Program __T__', 'P__T__', false, 0, false), (prog + 1, 'Moved __T__', 'M__T__', false, 0, false);
     INSERT INTO "tblProgramTransfer" ("ProgramTransferID", "UserID", "ProgramIDOriginal", "ProgramIDNew")
     VALUES ((SELECT coalesce(max("ProgramTransferID"), 0) + 1 FROM "tblProgramTransfer"), 1, prog, prog + 1);
+    INSERT INTO "tlkpRMRDescription" ("RMRDescription") VALUES ('RMR __T__') RETURNING "RMRDescriptionID" INTO rmr;
     INSERT INTO "tblProvider" ("ProviderID", "ProviderName", "PayeeName", "TaxID", "ProviderAPID", "Address1", "City", "State", "ZipCode",
         "ProviderCategory", "HoldPayments", "AbsenceCharge", "FCCNetwork", "Relative", "Denied", "SpanishSpeaking", "Paperless",
         "TrustlineApproval", "AgencyOwnedCenter", "Purge", "ICReport", "RMRDescriptionID", "LimitPrograms", "InitialSave")
     VALUES (prov, 'Provider __T__', 'Payee __T__', '99-__T__', 'AP__T__', '1 Main St', 'Town__T__', 'CA', '95000',
-        1, false, false, false, false, false, false, false, false, true, false, false, 0, 0, false);
+        1, false, false, false, false, false, false, false, false, true, false, false, rmr, 0, false);
     INSERT INTO "tblClassroom" ("ClassroomID", "ProviderID", "ClassName", "MentalHealthCare", "MaximumEnrollment") VALUES (cls, prov, 'Room __T__', false, 12);
     INSERT INTO "tblFamily" ("FamilyID", "PrimaryFirstName", "PrimaryLastName", "DivisionID", "CertStartDate", "CertStopDate",
         "Address1", "City", "State", "ZipCode", "WaiveFee", "Spanish", "SingleParent", "Paperless", "SSNConsent", "Certified",
@@ -87,20 +89,23 @@ BEGIN
     VALUES ((SELECT coalesce(max("ChildAbsenceID"), 0) + 1 FROM "tblChildAbsence"), abt, kid, '2026-03-04', '2026-03-04');
     INSERT INTO "tblFixedPayment" ("FixedPaymentID", "ChildID", "ProviderID", "ProgramID", "Description", "Amount", "StartDate", "StopDate", "Recurrence", "PaymentTypeID")
     VALUES ((SELECT coalesce(max("FixedPaymentID"), 0) + 1 FROM "tblFixedPayment"), kid, prov, prog, 'Fixed __T__', 321.45, '2026-01-01', '2026-06-30', 1, pt);
+    INSERT INTO "tlkpCareTime" ("CareTime") VALUES ('Care __T__') RETURNING "CareTimeID" INTO ct;
     INSERT INTO "tblAPLedger" ("LedgerID", "LedgerDate", "IssueDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",
         "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR",
         "UserID", "Void", "Exported", "ExportDate", "TransferDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "ControlNumber")
-    VALUES (ap, '2026-03-05', '2026-03-06', 1, 500000 + ap, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, rt, 0, 617.28, 2, 1234.56,
+    VALUES (ap, '2026-03-05', '2026-03-06', 1, 500000 + ap, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, rt, ct, 617.28, 2, 1234.56,
         false, 1, false, true, '2026-03-10', '2026-04-15', false, 0, false, false, false, false, 'CN__T__');
     INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
     VALUES (ar, '2026-02-01', 1, 700000 + ar, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false),
            (ar + 1, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee again __T__', 1, false),
            (ar + 2, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 0, 'Fee March __T__', 1, false);
+    INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Receipt __T__', 'R', true)
+    RETURNING "TransactionTypeID" INTO tt;
     INSERT INTO "tblCashReceiptResult" ("CashReceiptID", "InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
     SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, 700000 + ar, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
-        0, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
+        tt, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
     FROM generate_series(1, 2) i;
     INSERT INTO "tblFamilyPaymentPlanQueue" ("PaymentPlanQueueID", "FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount",
         "NumberOfPayments", "Void", "InvoiceIDs", "EntryDate")
@@ -114,10 +119,11 @@ BEGIN
         INSERT INTO "tlkpFoodProgramEligibility" ("FoodProgramEligibilityID", "EffectiveDate", "FamilySize", "IncomeStart", "IncomeStop", "FoodProgramEligibilityStatusID")
         SELECT fpe + i, '2025-07-01', 13, (ARRAY[0, 4000, 5000])[i], (ARRAY[3999.99, 4999.99, NULL])[i], fst + i FROM generate_series(1, 3) i;
     END IF;
+    INSERT INTO "tlkpNOACategory" ("NOACategory", "NOACategoryCode") VALUES ('Category __T__', 'C') RETURNING "NOACategoryID" INTO cat;
     INSERT INTO "tlkpNOATemplate" ("NOATemplateID", "NOATypeID", "NOACategoryID", "TemplateType", "NOAText", "Spanish", "Determination",
         "InitialApproval", "Change", "Recertification", "Denied", "Terminated", "PaymentChange", "DelinquentFee", "Referral", "Ineligibility",
         "ReqRcpt", "ReqChange", "Checklist")
-    VALUES ((SELECT coalesce(max("NOATemplateID"), 0) + 1 FROM "tlkpNOATemplate"), 0, 0, 'Type __T__', 'Text __T__', true,
+    VALUES ((SELECT coalesce(max("NOATemplateID"), 0) + 1 FROM "tlkpNOATemplate"), 0, cat, 'Type __T__', 'Text __T__', true,
         false, false, false, false, false, false, false, false, false, false, false, false, false);
     INSERT INTO "tlkpSpecialist" ("SpecialistID", "FirstName", "LastName", "Title", "Phone", "Active")
     VALUES ((SELECT coalesce(max("SpecialistID"), 0) + 1 FROM "tlkpSpecialist"), 'Sam', 'Spec__T__', 'Worker __T__', '5305550000', true);

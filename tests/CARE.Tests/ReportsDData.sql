@@ -59,7 +59,7 @@ BEGIN
     INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate",
         "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
         "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
-    SELECT '2026-04-05', 2, 7002, "FamilyID", "ChildID", "ProgramID", "ScheduleID", prov, '2026-03-01', '2026-03-31', "PaymentTypeID", 0, 0,
+    SELECT '2026-04-05', 2, 7002, "FamilyID", "ChildID", "ProgramID", "ScheduleID", prov, '2026-03-01', '2026-03-31', "PaymentTypeID", "RateTypeID", "CareTimeID",
            100, 5, 550, false, 1, false, false, false, 0, false, false, false, false
     FROM "tblAPLedger" WHERE "ProviderID" = prov;
     INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
@@ -71,7 +71,7 @@ BEGIN
         "ScheduleDetailID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total",
         "InExcessOfMonthlyRMR", "OnHold", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
     SELECT '2026-04-02', 'Q__T__', 1, l."FamilyID", l."ChildID", l."ProgramID", l."ScheduleID", NULL, prov, '2026-03-01', '2026-03-31',
-           l."PaymentTypeID", 0, 0, 60, 5, 300, false, false, false, false, false, false, false
+           l."PaymentTypeID", l."RateTypeID", l."CareTimeID", 60, 5, 300, false, false, false, false, false, false, false
     FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
     INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
     SELECT sd."ScheduleDetailID", 2 FROM "tblScheduleDetail" sd JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID" WHERE sc."ChildID" = kid;

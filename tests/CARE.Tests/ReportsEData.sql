@@ -97,14 +97,14 @@ BEGIN
     INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "StartDate",
         "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
         "ExportDate", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "TransferDate")
-    VALUES ('2026-04-05', 3, 7003, fam, kid, ct, sch, prov, '2026-01-01', '2026-01-31', pt, 0, 0, 456.78, 1, 456.78, false, 1, false, true,
+    VALUES ('2026-04-05', 3, 7003, fam, kid, ct, sch, prov, '2026-01-01', '2026-01-31', pt, (SELECT min("RateTypeID") FROM "tlkpRateType"), (SELECT min("CareTimeID") FROM "tlkpCareTime"), 456.78, 1, 456.78, false, 1, false, true,
         '2026-04-06', false, 0, false, false, false, false, '2026-04-10');
     INSERT INTO "tblProviderGarnishment" ("ProviderID", "GarnishmentType", "GarnishmentRate", "GarnishmentTotal", "StartDate", "StopDate", "PayTo")
         VALUES (prov, 1, 20, 200, '2026-05-01', '2026-12-31', prov) RETURNING "ProviderGarnishmentID" INTO ct;
     INSERT INTO "tblAPLedger" ("LedgerDate", "BatchID", "VoucherID", "FamilyID", "ChildID", "ProgramID", "ScheduleID", "ProviderID", "ProviderGarnishmentID",
         "StartDate", "StopDate", "PaymentTypeID", "RateTypeID", "CareTimeID", "Rate", "Units", "Total", "InExcessOfMonthlyRMR", "UserID", "Void", "Exported",
         "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner")
-    SELECT '2026-06-05', 4, 7004, fam, kid, "ProgramID", sch, prov, ct, '2026-05-01', '2026-05-31', pt, 0, 0, -20.25, 1, -20.25, false, 1, false, false,
+    SELECT '2026-06-05', 4, 7004, fam, kid, "ProgramID", sch, prov, ct, '2026-05-01', '2026-05-31', pt, (SELECT min("RateTypeID") FROM "tlkpRateType"), (SELECT min("CareTimeID") FROM "tlkpCareTime"), -20.25, 1, -20.25, false, 1, false, false,
         false, 0, false, false, false, false FROM "tblProgram" WHERE "ProgramName" = 'Program __T__';
     UPDATE "tblFamily" SET "CaseNumber" = 'C__T__' WHERE "FamilyID" = fam;
     INSERT INTO "tblStage1Invoicing" ("CaseNumber", "PID", "ParticipantLastName", "ParticipantFirstName", "ChildLastName", "ChildFirstName", "StartDate",

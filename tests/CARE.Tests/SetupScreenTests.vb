@@ -22,7 +22,7 @@ Public Class SetupScreenTests
     <InlineData("BankAccount")>
     <InlineData("AttendanceSheetStatus")>
     <InlineData("AttendanceSheetStatusGroup")>
-    <InlineData("AttendanceSheetStatusGroupProgram")>
+    <InlineData("AttendanceSheetStatusGroupProgram", "AttendanceSheetStatusGroup")>
     <InlineData("AttendanceSheetText")>
     <InlineData("BillingCategory")>
     <InlineData("CareTime")>
@@ -36,7 +36,7 @@ Public Class SetupScreenTests
     <InlineData("DocumentCategory")>
     <InlineData("EducationLevel")>
     <InlineData("Eligibility")>
-    <InlineData("Employer")>
+    <InlineData("Employer", "IndustryType")>
     <InlineData("Ethnicity")>
     <InlineData("FamilyFeeDescription")>
     <InlineData("FamilyFeeSchedule", "FamilyFeeDescription", "/ListContentByEffectiveDate?IsNew=false&Size=0&EffectiveDate=01/01/2026&DescriptionID=")>
@@ -44,11 +44,11 @@ Public Class SetupScreenTests
     <InlineData("FamilyNOACategory")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument")>
-    <InlineData("FamilyNOATemplate")>
+    <InlineData("FamilyNOATemplate", "FamilyNOACategory")>
     <InlineData("FamilyRequiredDocument")>
     <InlineData("FamilyStatus")>
     <InlineData("FixedFeeType")>
-    <InlineData("FoodProgramEligibility")>
+    <InlineData("FoodProgramEligibility", "FoodProgramEligibilityStatus")>
     <InlineData("FoodProgramEligibilityStatus")>
     <InlineData("FullTimeCutoff")>
     <InlineData("FullTimeCutoffByProgram")>
@@ -70,7 +70,7 @@ Public Class SetupScreenTests
     <InlineData("PovertyThreshold")>
     <InlineData("Program")>
     <InlineData("ProgramGroup")>
-    <InlineData("ProgramGroupProgram")>
+    <InlineData("ProgramGroupProgram", "ProgramGroup")>
     <InlineData("ProviderClassification")>
     <InlineData("ProviderNOATemplate")>
     <InlineData("ProviderNonOperationalDayType")>
@@ -83,7 +83,7 @@ Public Class SetupScreenTests
     <InlineData("Race")>
     <InlineData("Rank")>
     <InlineData("RateBook")>
-    <InlineData("RateBookDetailDescription")>
+    <InlineData("RateBookDetailDescription", "BillingCategory")>
     <InlineData("RateType")>
     <InlineData("RegionalMarketRate")>
     <InlineData("Relationship")>
@@ -98,12 +98,21 @@ Public Class SetupScreenTests
     <InlineData("TransactionType")>
     <InlineData("VendorType")>
     <InlineData("ZipCodeGroup")>
-    <InlineData("ZipCodeGroupZipCode")>
+    <InlineData("ZipCodeGroupZipCode", "ZipCodeGroup")>
     Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing, Optional listedUnderParent As String = Nothing)
         Dim path = "/Setup/" & screen
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
         Dim add = Site.GetPage(path & "/Add")
         Dim fields = Filled(add, tag, tag)
+        ' The market rate's keys are typed in: they name an age bracket, provider type and RMR that exist.
+        If screen = "RegionalMarketRate" Then
+            For Each k In {({"AgeBracketID", "tlkpAgeBracket", "AgeBracketId", """AgeBracket"", ""MinAge"", ""MaxAge""", "'Any', 90, 99"}),
+                           ({"ProviderTypeID", "tlkpProviderType", "ProviderTypeID", """ProviderType"", ""ProviderTypeExempt""", "'Any', false"}),
+                           ({"RMRDescriptionID", "tlkpRMRDescription", "RMRDescriptionID", """RMRDescription""", "'Any'"})}
+                fields(Array.IndexOf(fields, k(0)) + 1) = AttendanceFeeData.Scalar($"WITH n AS (INSERT INTO ""{k(1)}"" ({k(3)}) SELECT {k(4)} WHERE NOT EXISTS " &
+                    $"(SELECT 1 FROM ""{k(1)}"") RETURNING ""{k(2)}"") SELECT coalesce((SELECT ""{k(2)}"" FROM n), (SELECT min(""{k(2)}"") FROM ""{k(1)}""))").ToString()
+            Next
+        End If
         Dim parentId As String = Nothing
         If parent IsNot Nothing Then
             ' A row that the screen lists only with its parent (joined in the list's query) gets a new parent row.

@@ -56,6 +56,25 @@ Public Class UtilitiesScreenTests
     End Sub
 
     <Fact>
+    Public Sub AGroupWithUsersIsNotDeleted()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim logon = NewUser(groupID, Nothing)
+        Dim rights = Sql("SELECT count(*) FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0", groupID)
+
+        ' The database refuses the group while a user is in it: the group keeps its rights, and its user still signs in.
+        Site.Post("/Utilities/Security/DeleteGroup", "id", groupID.ToString())
+        Assert.Equal(rights, Sql("SELECT count(*) FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0", groupID))
+        SignIn(logon, "Passw0rd1")
+        ' Without its user it goes.
+        Sql("UPDATE ""tlkpUser"" SET ""GroupID"" = 1 WHERE ""Logon"" = @p0", logon)
+        Assert.Equal("true", Site.Post("/Utilities/Security/DeleteGroup", "id", groupID.ToString()))
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
+    End Sub
+
+    <Fact>
     Public Sub UsersAreFoundAndTheirLocksCleared()
         Dim logon = NewUser(1, Nothing)
         Assert.Contains(">" & logon & "</a>", Site.GetPage("/Utilities/User/Search?Name=&UserName=" & logon))
@@ -178,9 +197,12 @@ Public Class UtilitiesScreenTests
 
     <Fact>
     Public Sub ChildrenMoveFromOneProgramToAnother()
-        Dim childID = TestData.NextID("ChildID")
-        Dim fromID = TestData.NextID("ProgramID")
-        Dim toID = TestData.NextID("ProgramID")
+        Dim childID = Sql("INSERT INTO ""tblChild"" (""FamilyID"", ""FirstName"", ""LastName"", ""BirthDate"", ""ConcurrentCare"", ""LOA"", ""FosterChild"", ""GuardianChild"", " &
+                          """Exclude9600"", ""CD9608OnFile"", ""EntryDate"", ""ExcludeFromFoodProgram"") VALUES (@p0, 'Kim', 'Moved', '2021-05-01', false, false, false, false, " &
+                          "false, false, now(), false) RETURNING ""ChildID""", NewFamily(Nothing, 1))
+        Dim program = Function() Sql("INSERT INTO ""tblProgram"" (""ProgramName"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"") VALUES (@p0, false, 0, false) " &
+                                     "RETURNING ""ProgramID""", "Program " & TestData.UniqueText())
+        Dim fromID = program(), toID = program()
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
         Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
         Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
@@ -210,7 +232,10 @@ Public Class UtilitiesScreenTests
         Dim queueID = Sql("INSERT INTO ""tblProviderPaymentQueue"" (""QueueSubmissionDate"", ""UserID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", " &
                           """StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", " &
                           """OnHold"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""LockedUserID"") " &
-                          "VALUES (now(), 1, 1, 1, 1, 1, now(), now(), 1, 1, 1, 0, 0, 0, false, false, false, false, false, false, false, 1) RETURNING ""QueueID""")
+                          "SELECT now(), 1, c.""FamilyID"", c.""ChildID"", d.""ProgramID"", s.""ProviderID"", now(), now(), d.""PaymentTypeID"", d.""RateTypeID"", " &
+                          "(SELECT min(""CareTimeID"") FROM ""tlkpCareTime""), 0, 0, 0, false, false, false, false, false, false, false, 1 FROM ""tblSchedule"" s " &
+                          "JOIN ""tblScheduleDetail"" d USING (""ScheduleID"") JOIN ""tblChild"" c USING (""ChildID"") WHERE s.""ScheduleID"" = @p0 RETURNING ""QueueID""",
+                          New AttendanceFeeData().ScheduleID)
         Assert.Contains("Clear locks", Site.GetPage("/Utilities/ClearPPQLocks"))
         Site.Post("/Utilities/ClearPPQLocks/ClearPPQLocks")
         Assert.True(IsDBNull(Sql("SELECT ""LockedUserID"" FROM ""tblProviderPaymentQueue"" WHERE ""QueueID"" = @p0", queueID)))
@@ -244,10 +269,11 @@ Public Class UtilitiesScreenTests
         Site.Post("/Utilities/UpdateUtilities/UpdateFamilyFee", "EffectiveDate", "1990-12-01")
         Assert.Equal(2, CInt(Sql("SELECT ""Rank"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = @p0 AND ""EffectiveDate"" = '1990-12-01'", familyID)))
 
-        Dim providerID = Sql("WITH t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES (@p0, true) RETURNING ""ProviderTypeID"") " &
+        Dim providerID = Sql("WITH t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES (@p0, true) RETURNING ""ProviderTypeID""), " &
+            "r AS (INSERT INTO ""tlkpRMRDescription"" (""RMRDescription"") VALUES (@p0) RETURNING ""RMRDescriptionID"") " &
             "INSERT INTO ""tblProvider"" (""ProviderName"", ""ProviderTypeID"", ""ProviderCategory"", ""HoldPayments"", ""AbsenceCharge"", ""FCCNetwork"", ""Relative"", ""Denied"", " &
             """SpanishSpeaking"", ""Paperless"", ""TrustlineApproval"", ""AgencyOwnedCenter"", ""Purge"", ""ICReport"", ""RMRDescriptionID"", ""LimitPrograms"", ""InitialSave"") " &
-            "SELECT @p0, ""ProviderTypeID"", 1, false, false, false, false, false, false, false, false, false, false, false, 0, 0, true FROM t RETURNING ""ProviderID""", "Exempt " & TestData.UniqueText())
+            "SELECT @p0, ""ProviderTypeID"", 1, false, false, false, false, false, false, false, false, false, false, false, ""RMRDescriptionID"", 0, true FROM t, r RETURNING ""ProviderID""", "Exempt " & TestData.UniqueText())
         Site.Post("/Utilities/UpdateUtilities/UpdateIndependanceContractor")
         Assert.True(CBool(Sql("SELECT ""ICReport"" FROM ""tblProvider"" WHERE ""ProviderID"" = @p0", providerID)))
     End Sub
