@@ -65,13 +65,29 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
+    Public Sub J076_BulkAttendanceOfAProvidersChildrenWithAndWithoutAClassroomIsListedAndSubmitted()
+        Dim d As New AttendanceFeeData
+        Dim classroom = CStr(AttendanceFeeData.Scalar("INSERT INTO ""tblClassroom"" (""ProviderID"",""ClassName"",""MentalHealthCare"") VALUES (@p0,'Room',false) RETURNING ""ClassroomID""", d.ProviderID))
+        AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""ClassroomID"" = @p0 WHERE ""ScheduleID"" = @p1", CInt(classroom), d.ScheduleID)
+        For Each week In {({"", "03/03/2025", "03/07/2025"}), ({classroom, "03/10/2025", "03/14/2025"})}
+            Dim criteria As String() = {"ProviderID", d.ProviderID, "ClassroomID", week(0), "StartDate", week(1), "StopDate", week(2), "AttView", "4"}
+            Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
+            Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
+            Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
+            Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
+            Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
+        Next
+        Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
+    End Sub
+
+    <Fact>
     Public Sub J077_SubmittedAttendanceIsFoundInHistoryAndDeleted()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim history = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("105", Value(history, "total"))
-        Dim deleteForm = Regex.Match(history, "<form method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
+        Dim deleteForm = Regex.Match(history, "<form (?:data-call )?method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""success"":true", Site.Post(deleteForm.Groups(1).Value, FormFields(deleteForm.Value)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID))
     End Sub
@@ -145,11 +161,14 @@ Public Class AttendanceFeeScreenTests
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", "1", "UserID", "1")
         Assert.Equal(24D, d.Balance())
         Assert.Equal(-60D, CDec(AttendanceFeeData.Scalar("SELECT ""Total"" FROM ""tblARLedger"" WHERE ""InvoiceID"" = @p0 AND ""ReferenceNo"" = @p1", invoice, "CK" & d.FamilyID)))
+        Assert.Contains("""exists"":1", Site.GetPage($"/FamilyFee/CashReceiptEntry/CheckReferenceNumber?familyID={d.FamilyID}&referenceNumber=CK{d.FamilyID}"))
         Dim print = Site.GetPage("/FamilyFee/CashReceiptEntry/Print?UserID=1")
         Dim printAction = Regex.Match(print, "<form method=""post"" action=""([^""]*)""").Groups(1).Value
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, printAction, SiteFixture.Form("UserID", "1", "FamilyID", CStr(d.FamilyID), "ReferenceNo", "CK" & d.FamilyID, "ExportFormat", "PDF")))
         Assert.StartsWith("%PDF", pdf)
         Assert.Contains("(CK" & d.FamilyID & ") Tj", pdf)
+        ' The receipt's amount box, beside its "$": what it applied.
+        Assert.Matches("\(60\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", pdf)
     End Sub
 
     <Fact>
@@ -171,7 +190,7 @@ Public Class AttendanceFeeScreenTests
         Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
         Dim summary = Site.GetPage(search)
         Assert.Equal("84", Value(summary, "balance"))
-        Dim voidForm = Regex.Match(summary, "<form method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Dim voidForm = Regex.Match(summary, "<form (?:data-call )?method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
         Assert.Equal("0", Value(Site.GetPage(search), "balance"))
         Assert.Equal(0D, d.Balance())
@@ -180,10 +199,35 @@ Public Class AttendanceFeeScreenTests
     <Fact>
     Public Sub J084_ProjectedFeesListOverADateRange()
         Dim d As New AttendanceFeeData
-        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 5, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1)",
-                                  d.FamilyID, New Date(2025, 1, 1), New Date(2025, 12, 31))
+        ' The family screen runs the projection where the option is on.
+        Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "1")
+        Try
+            Site.GetPage($"/CaseManagement/Family/FamilyFeeProjectionResult?FamilyID={d.FamilyID}&EffectiveDate=03/01/2025&CalledByNOA=0")
+        Finally
+            Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "0")
+        End Try
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
+    End Sub
+    ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
+    ''' which calculates the family's fees (84.00 in March) into the fee results as the fee entry's calculation does.</summary>
+    <Fact>
+    Public Sub J084_ProjectionWithTheMOTCalculationCalculatesTheFees()
+        Dim d As New AttendanceFeeData
+        Dim options = {"Enable9600FamilyFeeProjection", "EnableMOTCalculation"}
+        Dim before = options.Select(Function(o) AttendanceFeeData.Scalar("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = @p0", o)).ToArray()
+        For Each o In options
+            AttendanceFeeData.Execute("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = @p0; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES (@p0, '1')", o)
+        Next
+        Try
+            Site.GetPage($"/CaseManagement/Family/FamilyFeeProjectionResult?FamilyID={d.FamilyID}&EffectiveDate=03/01/2025&CalledByNOA=0")
+        Finally
+            For i = 0 To 1
+                AttendanceFeeData.Execute("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = @p0", options(i))
+                If before(i) IsNot Nothing Then AttendanceFeeData.Execute("INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES (@p0, @p1)", options(i), before(i))
+            Next
+        End Try
+        Assert.Equal(84D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0 AND ""StartDate"" < '2025-04-01'", d.FamilyID)))
     End Sub
 End Class
 

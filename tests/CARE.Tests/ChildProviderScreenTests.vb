@@ -131,13 +131,18 @@ Public Class ChildProviderScreenTests
     ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
-        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Assert.Contains("name=""ChildID"" type=""text"" value=""" & childID & """", Site.GetPage("/CaseManagement/Schedule/Add/" & childID))
 
         Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
         Assert.Contains("/CaseManagement/Schedule/Show/" & scheduleID & """", Site.GetPage("/CaseManagement/Child/Schedules/" & childID))
         Assert.Contains("/CaseManagement/Child/Show/" & childID & """", Site.GetPage("/CaseManagement/Provider/Children/" & providerID))
+        ' The child's old schedule list links Show with the family that the action takes.
+        Dim show = "/CaseManagement/ChildSchedule/Show/" & scheduleID & "?familyID=" & familyID
+        Assert.Contains(show & """", Site.GetPage("/CaseManagement/ChildSchedule/List?childID=" & childID))
+        Assert.Contains("<h2>ChildSchedule", Site.GetPage(show))
         Using db As New CAREEntities
             Dim schedule = db.Schedules.Single(Function(s) s.ID = scheduleID)
             Assert.Equal(providerID, schedule.ProviderID)
@@ -196,6 +201,12 @@ Public Class ChildProviderScreenTests
             Assert.Contains("name=""PaymentTypeID"" type=""text"" value=""" & regularID & """", rowForm)
             Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+            ' A deleted row is gone from the working copy with its days (their delete cascades).
+            Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
+                      "StartTime", "08:00", "StopTime", "12:00", "Hours", "4", "WeeklyHours", "4", "FullTimeRate", "100", "Wednesday", "true")
+            Dim extra = CInt(AttendanceFeeData.Scalar("SELECT max(""ScheduleDetailID"") FROM ""tmpScheduleDetail"" WHERE ""ScheduleID"" = @p0", scheduleID))
+            Assert.Equal("The schedule detail was successfully deleted.", Site.Post(route & "0/Delete/01/" & extra))
+            Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tmpScheduleDetail"" WHERE ""ScheduleDetailID"" = @p0", extra)))
             ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
             Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
             Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
@@ -324,6 +335,27 @@ Public Class ChildProviderScreenTests
                 End Sub))
     End Sub
 
+    ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them.</summary>
+    <Fact>
+    Public Sub CopiedFederalHolidaysAreFoundByTheirDates()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim screen = "/CaseManagement/ProviderNonOperationalDay/"
+        Site.GetPage(screen & "CopyFedsHolidays?Dates=&Year=2028&ProviderID=" & providerID)
+        Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContent?parentId=" & providerID))
+        Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2028,12/31/2028"))
+    End Sub
+
+    ''' <summary>J058: the provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>
+    <Fact>
+    Public Sub DirectDepositNotificationsAreSummedByNotice()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim notice = "EFT" & TestData.UniqueText()
+        AttendanceFeeData.Scalar("INSERT INTO ""tblProviderDirectDepositNotification"" (""ProviderID"", ""EFTNotificationNo"", ""CheckDate"", ""InvoiceAmount"")
+                                 VALUES (@p0, @p1, '2027-02-05', 100.50), (@p0, @p1, '2027-02-05', 20.25)", providerID, notice)
+        Dim summary = Site.GetPage("/CaseManagement/ProviderDirectDepositNotification/ListSummaryContent?parentId=" & providerID)
+        Assert.Contains("<td>" & notice & "</td><td>2/5/2027</td><td>120.7500</td>", summary)
+    End Sub
+
     ''' <summary>The maximum-enrollment check: a provider full with other children's current schedules is reported.</summary>
     <Fact>
     Public Sub MaximumEnrollmentCheckReportsAFullProvider()
@@ -438,6 +470,18 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
     End Sub
 
+    ''' <summary>J057: a provider that a garnishment pays to is deleted, and the garnishment that paid it goes with it.</summary>
+    <Fact>
+    Public Sub DeletedProviderTakesTheGarnishmentsPayingItAlong()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim payee = ChildProviderData.NewProvider(Site, "Payee " & TestData.UniqueText())
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Garnishments/Create", "ProviderID", providerID.ToString(), "GarnishmentType", "1", "GarnishmentRate", "10",
+                  "GarnishmentTotal", "500", "StartDate", "01/01/2027", "StopDate", "12/31/2027", "PayTo", payee.ToString())
+        Site.Post("/CaseManagement/Provider/Delete/" & payee)
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = {payee}")))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {providerID}")))
+    End Sub
+
     ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
     ''' kept), found by the search and deleted.</summary>
     <Fact>
@@ -530,6 +574,62 @@ Public Class ChildProviderScreenTests
         Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", Site.GetPage(path & "RequiredDocuments/" & id))
     End Sub
 
+    ''' <summary>
+    ''' J072/J071 with their options on: a weekly row whose hours overlap another's on a shared day is refused; the schedule's
+    ''' page tells of the age bracket the child enters before its stop date; its update takes its rows' rates from the rate book.
+    ''' </summary>
+    <Fact>
+    Public Sub ScheduleRowsOverlapNextAgeBracketAndRateBookAreTakenOnWithTheirOptions()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Dim regularID, rateTypeID, detailID, bracketID As Integer
+        Using db As New CAREEntities
+            regularID = db.PaymentTypes.First(Function(t) t.Code = "01").ID
+            Dim rateType As New RateType With {.Name = "Weekly " & TestData.UniqueText()}
+            Dim book As New RateBook With {.Name = "Book " & TestData.UniqueText()}
+            Dim detail As New RateBookDetail With {.RateBook = book, .RateBookDetailDescription = New RateBookDetailDescription With {.Name = "Full week"}}
+            detail.RateBookDetailRates.Add(New RateBookDetailRate With {.EffectiveDate = #1/1/2026#, .StartAge = 0, .StopAge = 13, .RateType = rateType, .FullTimeRate = 275, .PartTimeRate = 150})
+            db.RateBookDetails.AddObject(detail)
+            Dim bracket As New AgeBracket With {.Name = "School age " & TestData.UniqueText(), .MinAge = 7, .MaxAge = 13}
+            db.AgeBrackets.AddObject(bracket)
+            db.SaveChanges()
+            db.Providers.Single(Function(p) p.ID = providerID).RateBookID = book.ID
+            db.SaveChanges()
+            rateTypeID = rateType.ID
+            detailID = detail.ID
+            bracketID = bracket.ID
+        End Using
+        Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/0/Create/01"
+        Dim row = Function(start As String, [stop] As String, day As String) Site.Post(route, "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(),
+            "RateTypeID", rateTypeID.ToString(), "RateBookDetailID", detailID.ToString(), "StartTime", start, "StopTime", [stop], "Hours", "2", "WeeklyHours", "4",
+            "FullTimeRate", "100", day, "true", "Variable", "false")
+        Try
+            ChildProviderData.WithOption("ValidateScheduleTimeOverlap", "1",
+                Sub()
+                    Assert.Contains("successfully updated", row("08:00", "12:00", "Tuesday"))
+                    Assert.Contains("Overlapping Days and/ or times have been entered.", row("11:00", "13:00", "Tuesday"))
+                    Assert.Contains("successfully updated", row("11:00", "13:00", "Wednesday"))
+                End Sub)
+            Site.GetPage("/CaseManagement/Schedule/" & scheduleID & "/Enrollment/SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
+            ChildProviderData.WithOption("ScheduleAgeBracket", "1",
+                Sub() Assert.Contains("The child will turn age 7 on 1/2/2027.", Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID)))
+            ChildProviderData.WithOption("SyncScheduleRateBook", "1",
+                Sub() Site.Post("/CaseManagement/Schedule/Update/" & scheduleID, "ChildID", childID.ToString(), "ProviderID", providerID.ToString(), "ProviderName", "", "ProviderPaymentNotes", "", "StartDate", "01/01/2027",
+                                "StopDate", "06/30/2027", "PrimaryProvider", "true", "IncludeInProjection", "true", "IncludeInFamilyFee", "true", "UpdateChildEnrolledDate", "0"))
+            Using db As New CAREEntities
+                Assert.Equal({"275.0000/150.0000", "275.0000/150.0000"}, db.ScheduleDetails.Where(Function(d) d.Schedule.ID = scheduleID).ToList().
+                             Select(Function(d) d.FullTimeRate.Value.ToString("0.0000") & "/" & d.PartTimeRate.Value.ToString("0.0000")).ToArray())
+            End Using
+        Finally
+            ' The age bracket is the whole agency's: removed.
+            Using db As New CAREEntities
+                db.AgeBrackets.DeleteObject(db.AgeBrackets.Single(Function(b) b.ID = bracketID))
+                db.SaveChanges()
+            End Using
+        End Try
+    End Sub
+
     ''' <summary>A new schedule of a new child with a new provider; its ID.</summary>
     Private Function NewScheduleOfANewChild() As Integer
         Return ChildProviderData.NewSchedule(Site, ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()),
@@ -552,7 +652,8 @@ Public Class ChildProviderScreenTests
         Dim selector = Net.WebUtility.HtmlDecode(Regex.Match(edit, "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value)
         Assert.Contains(taskName, Site.GetPage(selector))
         Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
-        Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False")
+        ' The change answers its Edit page (the task list that the page renders on GET is left out of the POST's answer).
+        Assert.Contains("<h2>Edit ScheduleCompliance</h2>", Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False"))
         Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")
                                               WHERE c.""ScheduleComplianceID"" = @p0 AND c.""DueDate"" = '2027-05-15'", CInt(id)).ToString()
         Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", Site.Post("/CaseManagement/ScheduleComplianceTask/MarkComplete?scheduleComplianceTaskID=" & taskID))

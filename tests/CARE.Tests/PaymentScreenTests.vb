@@ -116,8 +116,6 @@ Public Class PaymentScreenTests
         c.Post()
         Dim number = 5000 + CInt(c.Child) Mod 100000
         Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number}) RETURNING ""BankAccountID""")
-        PaymentCase.Scalar("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" IN ('CheckFormat', 'CheckStubFormat', 'PrintCheckNumber');
-            INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('CheckFormat', '1'), ('CheckStubFormat', '0'), ('PrintCheckNumber', '1')")
 
         ' Print the voucher's check from the bank account's next number (the print form posts to the voucher report).
         Assert.Contains("Print checks", Site.GetPage(Area & "CheckRegister/PrintCheck"))
@@ -142,6 +140,35 @@ Public Class PaymentScreenTests
 
         Site.Post(Area & "CheckRegister/Void", "CheckID", check.ToString(), "dataSource", "1")
         Assert.Contains("<td>Yes</td><td>Yes</td><td>1,080.00</td>", Site.GetPage(Area & list))
+    End Sub
+
+    ''' <summary>J089: with DirectDepositExportFormat 2 the direct deposit export is the ACH file: 94-character records in
+    ''' blocks of ten, the provider's account credited with the voucher (1,080.00), and the batch's and file's totals.</summary>
+    <Fact>
+    Public Sub DirectDepositExportInTheACHLayoutCreditsTheProvidersAccount()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        PaymentCase.Scalar($"UPDATE ""tblProvider"" SET ""DirectDeposit"" = true, ""BankTransitNumber"" = '121000358', ""BankAccountNumber"" = 'A{c.Child}' WHERE ""ProviderID"" = {c.Provider}")
+        Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""TransitNumber"", ""BankAccountNumber"", ""BankName"", ""NextCheckNumber"")
+            VALUES ('D{c.Tag}', 'Deposits', '011000015', '9', 'First Bank', 700) RETURNING ""BankAccountID""")
+        Dim format = PaymentCase.Scalar("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '2' WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        Try
+            Dim lines = Site.Post(Area & "ProviderPaymentHistory/DirectDepositExport", "DivisionID", "0", "ChildID", c.Child, "DataSource", "1",
+                                  "CheckBankAccountID", bank.ToString(), "StartingCheckNumber", "", "CheckDate", "12/2/2026").TrimEnd().Split({vbCrLf, vbLf}, StringSplitOptions.None)
+            Assert.Equal(10, lines.Length)
+            Assert.All(lines, Sub(line) Assert.Equal(94, line.Length))
+            Assert.StartsWith("101 011000015", lines(0))
+            Assert.StartsWith("5220", lines(1))
+            Assert.Equal("622121000358" & $"A{c.Child}".PadRight(17) & "0000108000" & c.Provider.PadRight(15) & $"PROVIDER T{c.Tag.ToUpper()}".PadRight(22) & "  001100001" & "0000001", lines(2))
+            Assert.StartsWith("82200000010012100035000000000000000000108000", lines(3))
+            Assert.StartsWith("9000001000001000000010012100035000000000000000000108000", lines(4))
+            Assert.Equal(New String("9"c, 94), lines(9))
+            Assert.Equal(700, CInt(PaymentCase.Scalar($"SELECT k.""CheckNumber"" FROM ""tblAPLedger"" l JOIN ""tblCheck"" k ON k.""CheckID"" = l.""CheckID"" WHERE l.""ChildID"" = {c.Child} LIMIT 1")))
+        Finally
+            PaymentCase.Scalar($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{format}' WHERE ""OptionName"" = 'DirectDepositExportFormat'")
+        End Try
     End Sub
 
     Private Shared Function CountOf(text As String, part As String) As Integer
@@ -284,11 +311,6 @@ Friend Class PaymentCase
     End Function
 
     Private Const CaseSql As String = "
-INSERT INTO ""tlkpRateType"" (""RateTypeID"", ""RateType"") VALUES (1, 'Hourly'), (2, 'Daily'), (3, 'Weekly'), (4, 'Monthly') ON CONFLICT DO NOTHING;
-INSERT INTO ""tlkpCareTime"" (""CareTimeID"", ""CareTime"", ""HoursStart"", ""HoursStop"") VALUES (1, 'Full time', 5, 24), (2, 'Part time', 0, 5)
-    ON CONFLICT (""CareTimeID"") DO UPDATE SET ""HoursStart"" = excluded.""HoursStart"", ""HoursStop"" = excluded.""HoursStop"";
-SELECT setval(pg_get_serial_sequence('""tlkpRateType""', 'RateTypeID'), (SELECT max(""RateTypeID"") FROM ""tlkpRateType""));
-SELECT setval(pg_get_serial_sequence('""tlkpCareTime""', 'CareTimeID'), (SELECT max(""CareTimeID"") FROM ""tlkpCareTime""));
 INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeExempt"") VALUES ('T{T}', false);
 INSERT INTO ""tlkpRMRDescription"" (""RMRDescription"") VALUES ('T{T}');
 INSERT INTO ""tlkpAgeBracket"" (""AgeBracket"", ""MinAge"", ""MaxAge"") VALUES ('T{T}', 0, 13);
@@ -297,9 +319,9 @@ INSERT INTO ""tlkpAgeGroup"" (""AgeGroup"", ""AgeGroupCode"") VALUES ('T{T}', 'T
 INSERT INTO ""tblProgram"" (""ProgramName"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"")
     SELECT 'T{T}', false, ""RMRDescriptionID"", false FROM ""tlkpRMRDescription"" WHERE ""RMRDescription"" = 'T{T}';
 INSERT INTO ""tlkpRegionalMarketRate"" (""RMRDescriptionID"", ""EffectiveDate"", ""ProviderTypeID"", ""AgeBracketID"", ""CareTimeID"", ""RateTypeID"", ""Rate"")
-    SELECT d.""RMRDescriptionID"", '2026-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", 1, 2, 45
-    FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b
-    WHERE d.""RMRDescription"" = 'T{T}' AND t.""ProviderType"" = 'T{T}' AND b.""AgeBracket"" = 'T{T}';
+    SELECT d.""RMRDescriptionID"", '2026-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", c.""CareTimeID"", r.""RateTypeID"", 45
+    FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b, ""tlkpCareTime"" c, ""tlkpRateType"" r
+    WHERE d.""RMRDescription"" = 'T{T}' AND t.""ProviderType"" = 'T{T}' AND b.""AgeBracket"" = 'T{T}' AND c.""CareTime"" = 'Full time' AND r.""RateType"" = 'Daily';
 INSERT INTO ""tblFamily"" (""FamilyID"", ""DivisionID"", ""PrimaryFirstName"", ""PrimaryLastName"", ""WaiveFee"", ""Spanish"", ""SingleParent"", ""Paperless"",
     ""SSNConsent"", ""Certified"", ""OnAid"", ""NoLongerOnAid"", ""TwoParent"", ""SecondaryAddSMS"", ""PrimaryAddSMS"")
     VALUES ({F}, 1, 'Pat', 'T{T}', false, false, false, false, false, false, false, false, false, false, false);
@@ -317,8 +339,8 @@ INSERT INTO ""tblSchedule"" (""ScheduleID"", ""ChildID"", ""ProviderID"", ""Star
     SELECT {S}, {C}, {P}, '2026-10-01', true, true, true, false, false, false, false, false, false, false, false, now(), ""AgeGroupID"" FROM ""tlkpAgeGroup"" WHERE ""AgeGroup"" = 'T{T}';
 INSERT INTO ""tblScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""Variable"", ""Hours"", ""Evening"", ""Weekend"", ""RateTypeID"", ""FullTimeRate"", ""PartTimeRate"",
     ""FullTimeCoPay"", ""PartTimeCoPay"", ""ProgramID"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"")
-    SELECT {S}, t.""PaymentTypeID"", false, 8, false, false, 2, 50, 30, 5, 3, g.""ProgramID"", false, false, false, false, false
-    FROM ""tlkpPaymentType"" t, ""tblProgram"" g WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}';
+    SELECT {S}, t.""PaymentTypeID"", false, 8, false, false, r.""RateTypeID"", 50, 30, 5, 3, g.""ProgramID"", false, false, false, false, false
+    FROM ""tlkpPaymentType"" t, ""tblProgram"" g, ""tlkpRateType"" r WHERE t.""PaymentType"" = 'T{T}' AND g.""ProgramName"" = 'T{T}' AND r.""RateType"" = 'Daily';
 INSERT INTO ""tblAttendanceHistory"" (""ChildID"", ""ProviderID"", ""AttendanceDate"", ""TotalHours"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
     VALUES ({C}, {P}, '2026-10-05', 8, false, false, false, false), ({C}, {P}, '2026-10-06', 8, false, false, false, false), ({C}, {P}, '2026-10-07', 3, false, false, false, false);
 INSERT INTO ""tblFixedPayment"" (""ChildID"", ""ProviderID"", ""ProgramID"", ""Description"", ""Amount"", ""StartDate"", ""Recurrence"", ""PaymentTypeID"")

@@ -105,7 +105,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J152_J154_FeeReceiptAndRegister()
         AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
-                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT")
+                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
         ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
         AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
                        "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),
@@ -231,6 +231,15 @@ Public Class ReportsCTests
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
     <Fact>
+    Public Sub J164_FamilyWithoutIncomeHistoryUnderTheFormsEmptySizeAndIncome()
+        Sql("DELETE FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" IN (SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam & "); " &
+            "DELETE FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam)
+        Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", "2", "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+                          "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "SizeFrom", "", "SizeTo", "", "IncomeTotalFrom", "", "IncomeTotalTo", "")
+        AssertPdf(file, "Pat Fam" & T)
+    End Sub
+
+    <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
         Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
@@ -241,6 +250,11 @@ Public Class ReportsCTests
         ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
         Assert.Equal("1:Kim Kid" & T & ":1;2:Pat Fam" & T & ":4321.0000:1", Sql("SELECT string_agg(concat_ws(':', ""DetailType"", ""MemberName"", ""WorkerIncome"", ""FoodProgramReduced""), ';') " &
                      "FROM ""srptFoodProgramApplication""('2026-03-01', 1, 0, " & Fam & ")"))
+        ' A header posted for another division is kept under that division, not under the next number of the table.
+        Dim other = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""Division"", ""DivisionCode"", ""ReferenceNumberRequired"", ""Inactive"") " &
+                        "SELECT max(""DivisionID"") + 7, 'Div " & T & "', 'D" & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""").ToString()
+        Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & other, "CenterName", "Other " & T, "Address", "6 Elm", "City", "Town", "ZipCode", "95000", "PhoneNumber", "")
+        Assert.Equal("Other " & T, Sql("SELECT ""CenterName"" FROM ""tblFoodProgramApplicationReport_Header"" WHERE ""DivisionID"" = " & other))
     End Sub
     <Fact>
     Public Sub J156_FeeStatementStandardLayout()
@@ -251,13 +265,13 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J160_FamilyNoticesOfAction()
         Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
-        ' The approval in the default staff layout: the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
-        AssertPdf(Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()), "[X] Services Approved to Begin:", "Pat Fam" & T,
+        ' The approval in the staff layout (ZENROVEX 4): the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "4", Function() Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())), "[X] Services Approved to Begin:", "Pat Fam" & T,
                   "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
         ' With the fee projection on, the twelve months from the effective month (March 2026) and the family's projected fee in each.
         Sql("INSERT INTO ""tblFamilyFeeProjectionResult"" (""FamilyID"", ""ChildID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"") " &
             "VALUES (" & Fam & ", " & Kid & ", '2026-03-02', '2026-03-06', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-06', '2026-04-10', 1, 1, 1, 4, 5, 20), (" & Fam & ", " & Kid & ", '2026-04-13', '2026-04-17', 1, 1, 1, 2.5, 5, 12.5)")
-        AssertPdf(WithOption("EnableNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())),
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "4", Function() WithOption("EnableNOAFamilyFeeProjection", "1", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString()))),
                   "Mar 2026", "Feb 2027", "20.00", "32.50", "0.00")
         ' The same under the state layout (notice type 5) with its own option.
         Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 5 WHERE ""FamilyNOAID"" = " & noa)
@@ -395,6 +409,19 @@ Public Class ReportsCTests
             If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
         Next
     End Sub
+    ''' <summary>Bulk DALLAFEN notices (type 2) in the layouts the option FamilyNOAFormatDALLAFEN picks: the Consortium layout (3)
+    ''' and the standard layouts (5) of a denial (ST111) and a change (ST114), each printing the family's notice.</summary>
+    <Theory>
+    <InlineData("3", "Change")>
+    <InlineData("5", "Denied")>
+    <InlineData("5", "Change")>
+    Public Sub J160_BulkNoticesInTheDALLAFENLayouts(format As String, action As String)
+        Dim file = WithOption("FamilyNOAFormatDALLAFEN", format, Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
+            "FamilyNOATypeID", "2", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+            "ShowTerminated", "0", "NOADate", "03/31/2026", "GivenDate", "03/31/2026", "NOAText", "Notice " & T, action, "true", "Mailed", "true"))
+        AssertPdf(file, "Pat Fam" & T)
+    End Sub
+
     <Fact>
     Public Sub J160_BulkNoticesAndSignature()
         ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.

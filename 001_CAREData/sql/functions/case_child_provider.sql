@@ -21,6 +21,14 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProgramName"
 $$;
 
+-- ProviderRepository.Delete: before the provider is deleted, the garnishments that pay to it (PayTo) go, since
+-- their payee is gone.
+CREATE OR REPLACE FUNCTION "sdelProvider_ProviderGarnishmentPayTo"("criProviderID" integer DEFAULT NULL) RETURNS integer
+LANGUAGE sql AS $$
+    WITH d AS (DELETE FROM "tblProviderGarnishment" g WHERE g."PayTo" = "criProviderID" RETURNING 1)
+    SELECT count(*)::integer FROM d
+$$;
+
 -- ProviderRepository.TrustLineCaseNumberListing: the families and children that the provider has had schedules for,
 -- with the family's case number.
 CREATE OR REPLACE FUNCTION "ProviderCaseNumberHistory"("criProviderID" integer DEFAULT NULL)
@@ -518,7 +526,7 @@ CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerDay"("criScheduleID"
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
-    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."Hours" > "criMaxHours"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "sfrmSchedule_ValidateMaxHoursPerDay"."PaymentTypeCode" AND t."Hours" > "criMaxHours"
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerWeek"("criScheduleID" integer DEFAULT NULL, "criMaxHours" numeric DEFAULT NULL,
@@ -526,7 +534,7 @@ CREATE OR REPLACE FUNCTION "sfrmSchedule_ValidateMaxHoursPerWeek"("criScheduleID
 RETURNS integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tmpScheduleDetail" t JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = t."PaymentTypeID"
-    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
+    WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "sfrmSchedule_ValidateMaxHoursPerWeek"."PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
 $$;
 
 -- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's
@@ -809,6 +817,18 @@ LANGUAGE sql STABLE AS $$
     FROM "tblProviderGarnishment" g LEFT JOIN "tblProvider" p ON p."ProviderID" = g."PayTo"
     WHERE g."ProviderID" = "criProviderID"
     ORDER BY g."StartDate" DESC, g."ProviderGarnishmentID" DESC
+$$;
+
+-- ProviderDirectDepositNotificationRepository.ListSummary (the provider's direct-deposit notifications): one row a
+-- notification (its EFT number and check date) with the total of its lines.
+CREATE OR REPLACE FUNCTION "ProviderDirectDepositNotification"("criProviderID" integer DEFAULT NULL)
+RETURNS TABLE ("ProviderID" integer, "EFTNotificationNo" text, "CheckDate" timestamp, "Total" numeric)
+LANGUAGE sql STABLE AS $$
+    SELECT n."ProviderID", n."EFTNotificationNo", n."CheckDate", sum(n."InvoiceAmount")
+    FROM "tblProviderDirectDepositNotification" n
+    WHERE n."ProviderID" = "criProviderID"
+    GROUP BY n."ProviderID", n."EFTNotificationNo", n."CheckDate"
+    ORDER BY n."CheckDate" DESC, n."EFTNotificationNo"
 $$;
 
 -- ScheduleDetailTempRepository.QuickPickScheduleRateBook: the rates of the provider's rate book that fit a schedule
