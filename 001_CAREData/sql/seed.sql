@@ -634,3 +634,7 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 -- procs (issue 28 case 9, spCalc_MOT): the MOT calculation switch that the family fee projection reads (off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'EnableMOTCalculation', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'EnableMOTCalculation');
+-- fkeys (issue 25, case 4: foreign keys): NOA type 6, the family letter that the NOA report prints
+-- (FamilyNOAReportController), so that a letter's notice names a type that exists.
+INSERT INTO "tlkpNOAType" ("NOATypeID", "NOAType") VALUES (6, 'Family Letter') ON CONFLICT DO NOTHING;
+SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max("NOATypeID") FROM "tlkpNOAType"));
