@@ -5178,13 +5178,14 @@ END$$;
 -- rows, as the code expects of it (e.g. a security group that still has users). They are checked when the transaction
 -- commits (DEFERRABLE INITIALLY DEFERRED): one SaveChanges deletes a parent's rows and the parent in no fixed order.
 -- The lines, days and tasks of a schedule, income, schedule compliance record or service need go with it (ON DELETE
--- CASCADE): the screens delete the record alone.
+-- CASCADE): the screens delete the record alone (a working schedule row's days the model deletes with it).
 -- Left out where the code writes keys that name no row: 0 for none in the family fee work tables' and ledgers' care
 -- time, rate type, transaction type and program, in a notice's child without a provider and in a family reminder without
 -- a specialist; certificate type 15 of the bulk certificates, which no certificate report type names; the agency image
--- saved under AgencyID 0 before its agency; user -1 of the budget projection's results; document category 1 that the
--- 9600 report files under when no category "96" exists; and the family and provider compliance tasks' record key, which
--- holds a compliance record's key or a reminder's (FamilyReminderRepository, ProviderReminder save their tasks under it).
+-- saved under AgencyID 0 before its agency; RMR 1 that a new provider holds until one is chosen (Provider's field
+-- default); user -1 of the budget projection's results; document category 1 that the 9600 report files under when no
+-- category "96" exists; and the family and provider compliance tasks' record key, which holds a compliance record's key
+-- or a reminder's (FamilyReminderRepository, ProviderReminder save their tasks under it).
 ALTER TABLE "tblChildAbsence" ADD CONSTRAINT "FK_tblChildAbsence_tlkpAbsenceType" FOREIGN KEY ("AbsenceTypeID") REFERENCES "tlkpAbsenceType" ("AbsenceTypeID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpAccountCode" ADD CONSTRAINT "FK_tlkpAccountCode_tblProgram" FOREIGN KEY ("ProgramID") REFERENCES "tblProgram" ("ProgramID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpAccountCode" ADD CONSTRAINT "FK_tlkpAccountCode_tblProvider" FOREIGN KEY ("ProviderID") REFERENCES "tblProvider" ("ProviderID") DEFERRABLE INITIALLY DEFERRED;
@@ -5571,7 +5572,6 @@ ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tlkpProviderType" FOREI
 ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tlkpSpecialist" FOREIGN KEY ("ProviderSpecialistID") REFERENCES "tlkpSpecialist" ("SpecialistID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tlkpSpecialist_Trustline" FOREIGN KEY ("TrustlineSpecialistID") REFERENCES "tlkpSpecialist" ("SpecialistID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlnkProviderStatus" ADD CONSTRAINT "FK_tlnkProviderStatus_tblProvider" FOREIGN KEY ("ProviderID") REFERENCES "tblProvider" ("ProviderID") DEFERRABLE INITIALLY DEFERRED;
-ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tlkpRMRDescription" FOREIGN KEY ("RMRDescriptionID") REFERENCES "tlkpRMRDescription" ("RMRDescriptionID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tblRateBook" FOREIGN KEY ("RateBookID") REFERENCES "tblRateBook" ("RateBookID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblRateBook" ADD CONSTRAINT "FK_tblRateBook_tblProvider" FOREIGN KEY ("ProviderID") REFERENCES "tblProvider" ("ProviderID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblProvider" ADD CONSTRAINT "FK_tblProvider_tlkpTrustlineResults" FOREIGN KEY ("TrustlineResultsID") REFERENCES "tlkpTrustlineResults" ("TrustlineResultsID") DEFERRABLE INITIALLY DEFERRED;
@@ -5599,7 +5599,7 @@ ALTER TABLE "tblScheduleCompliance" ADD CONSTRAINT "FK_tblScheduleCompliance_tbl
 ALTER TABLE "tblScheduleCompliance" ADD CONSTRAINT "FK_tblScheduleCompliance_tlkpSpecialist" FOREIGN KEY ("SpecialistID") REFERENCES "tlkpSpecialist" ("SpecialistID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleComplianceTask" ADD CONSTRAINT "FK_tblScheduleComplianceTask_tblScheduleCompliance" FOREIGN KEY ("ScheduleComplianceID") REFERENCES "tblScheduleCompliance" ("ScheduleComplianceID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlnkScheduleDetailDay" ADD CONSTRAINT "FK_tlnkScheduleDetailDay_tblScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tblScheduleDetail" ("ScheduleDetailID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
-ALTER TABLE "tmpScheduleDetailDay" ADD CONSTRAINT "FK_tmpScheduleDetailDay_tmpScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tmpScheduleDetail" ("ScheduleDetailID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tmpScheduleDetailDay" ADD CONSTRAINT "FK_tmpScheduleDetailDay_tmpScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tmpScheduleDetail" ("ScheduleDetailID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleDetail" ADD CONSTRAINT "FK_tblScheduleDetail_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tmpScheduleDetail" ADD CONSTRAINT "FK_tmpScheduleDetail_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleFee" ADD CONSTRAINT "FK_tblScheduleFee_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
