@@ -113,6 +113,12 @@ Public Class SetupScreenTests
                     $"(SELECT 1 FROM ""{k(1)}"") RETURNING ""{k(2)}"") SELECT coalesce((SELECT ""{k(2)}"" FROM n), (SELECT min(""{k(2)}"") FROM ""{k(1)}""))").ToString()
             Next
         End If
+        ' A new age bracket may not overlap another: it takes the ages above those of the brackets other tests left.
+        If screen = "AgeBracket" Then
+            Dim above = CInt(AttendanceFeeData.Scalar("SELECT ceil(coalesce(max(""MaxAge""), 0)) + 1 FROM ""tlkpAgeBracket"""))
+            fields(Array.IndexOf(fields, "MinAge") + 1) = above.ToString()
+            fields(Array.IndexOf(fields, "MaxAge") + 1) = (above + 1).ToString()
+        End If
         Dim parentId As String = Nothing
         If parent IsNot Nothing Then
             ' A row that the screen lists only with its parent (joined in the list's query) gets a new parent row.
