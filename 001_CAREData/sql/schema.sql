@@ -5178,7 +5178,8 @@ END$$;
 -- rows, as the code expects of it (e.g. a security group that still has users). They are checked when the transaction
 -- commits (DEFERRABLE INITIALLY DEFERRED): one SaveChanges deletes a parent's rows and the parent in no fixed order.
 -- The lines, days and tasks of a schedule, income, schedule compliance record or service need go with it (ON DELETE
--- CASCADE): the screens delete the record alone.
+-- CASCADE): the screens delete the record alone; but a working-copy schedule row's days, which the model deletes with it
+-- (its cascade), are not deleted again here: the row's delete would take them first and the model's delete of them fail.
 -- Left out where the code writes keys that name no row: 0 for none in the family fee work tables' and ledgers' care
 -- time, rate type, transaction type and program, in a notice's child without a provider and in a family reminder without
 -- a specialist; certificate type 15 of the bulk certificates, which no certificate report type names; the agency image
@@ -5599,7 +5600,7 @@ ALTER TABLE "tblScheduleCompliance" ADD CONSTRAINT "FK_tblScheduleCompliance_tbl
 ALTER TABLE "tblScheduleCompliance" ADD CONSTRAINT "FK_tblScheduleCompliance_tlkpSpecialist" FOREIGN KEY ("SpecialistID") REFERENCES "tlkpSpecialist" ("SpecialistID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleComplianceTask" ADD CONSTRAINT "FK_tblScheduleComplianceTask_tblScheduleCompliance" FOREIGN KEY ("ScheduleComplianceID") REFERENCES "tblScheduleCompliance" ("ScheduleComplianceID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlnkScheduleDetailDay" ADD CONSTRAINT "FK_tlnkScheduleDetailDay_tblScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tblScheduleDetail" ("ScheduleDetailID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
-ALTER TABLE "tmpScheduleDetailDay" ADD CONSTRAINT "FK_tmpScheduleDetailDay_tmpScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tmpScheduleDetail" ("ScheduleDetailID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tmpScheduleDetailDay" ADD CONSTRAINT "FK_tmpScheduleDetailDay_tmpScheduleDetail" FOREIGN KEY ("ScheduleDetailID") REFERENCES "tmpScheduleDetail" ("ScheduleDetailID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleDetail" ADD CONSTRAINT "FK_tblScheduleDetail_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tmpScheduleDetail" ADD CONSTRAINT "FK_tmpScheduleDetail_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblScheduleFee" ADD CONSTRAINT "FK_tblScheduleFee_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
