@@ -193,9 +193,11 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
                 Return If(_textSet, _text, ReportText.Format(_value, OutputFormat, CurrencyCulture))
             End Get
             Set(value As String)
-                If value IsNot Nothing AndAlso value.StartsWith("=") AndAlso String.IsNullOrEmpty(DataField) Then Expression = value
-                Dim sum = System.Text.RegularExpressions.Regex.Match(If(value, ""), "^=\s*Sum\((.*)\)$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
-                If sum.Success Then Aggregate = "=" & sum.Groups(1).Value
+                If value IsNot Nothing AndAlso value.StartsWith("=") Then
+                    If String.IsNullOrEmpty(DataField) Then Expression = value
+                    Dim sum = System.Text.RegularExpressions.Regex.Match(value, "^=\s*Sum\((.*)\)$", System.Text.RegularExpressions.RegexOptions.IgnoreCase)
+                    If sum.Success Then Aggregate = "=" & sum.Groups(1).Value
+                End If
                 _text = value
                 _textSet = True
             End Set

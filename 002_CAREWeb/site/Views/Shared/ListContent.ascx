@@ -26,7 +26,8 @@
     Dim Row = Function(id As String) New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}, {"familyID", ViewContext.RouteData.Values("familyID")}}
     ' Rows keyed by a token (a text ID) open through the controller's actions that take it as TokenID (a rate book
     ' detail's age brackets: ShowRateBookDetailRate, EditDetailRate), their other parameters from the row, else the request.
-    Dim tokenActions = ViewContext.Controller.GetType().GetMethods().Where(Function(m) itemType IsNot Nothing AndAlso itemType.GetProperty(If(keyName, ""))?.PropertyType Is GetType(String) AndAlso m.GetParameters().Any(Function(q) q.Name = "TokenID")).ToList()
+    Dim tokenKeyed = itemType IsNot Nothing AndAlso itemType.GetProperty(If(keyName, ""))?.PropertyType Is GetType(String)
+    Dim tokenActions = ViewContext.Controller.GetType().GetMethods().Where(Function(m) tokenKeyed AndAlso m.GetParameters().Any(Function(q) q.Name = "TokenID")).ToList()
     Dim Link = Function(verb As String, item As Object, id As String) As String
                    Dim action = tokenActions.FirstOrDefault(Function(m) m.Name.StartsWith(verb))
                    If action Is Nothing Then Return Url.Action(verb, Row(id))
