@@ -208,6 +208,11 @@ Public Class AttendanceFeeScreenTests
         End Try
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
+        ' A line opens and saves by the key that the inherited Edit(id) and Update(id) take.
+        Dim edit = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(page, "href=""([^""]*/Edit\?[^""]*)"">Edit<").Groups(1).Value))
+        Dim fields = FormFields(edit)
+        fields(Array.IndexOf(fields, "Total") + 1) = "90.00"
+        Assert.Equal("90.00", Value(Site.Post(Regex.Match(edit, "<form method=""post"" action=""([^""]*)""").Groups(1).Value, fields), "total"))
     End Sub
     ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
     ''' which calculates the family's fees (84.00 in March) into the fee results as the fee entry's calculation does.</summary>

@@ -1,8 +1,8 @@
 <%@ Page Title="Edit fee line" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Edit fee line</h2>
-    <% Dim t As String = Model.GetType().Name
-       Dim key As String = Char.ToLower(t(0)) & t.Substring(1) & "ID" %>
+    <%-- The line's key goes by the name its controller's Edit and Update take it (familyFeeEntryID ..., id). --%>
+    <% Dim key As String = ViewContext.Controller.GetType().GetMethod("Edit").GetParameters()(0).Name %>
     <%= Html.ValidationSummary() %>
     <form method="post" action="<%= Url.Action("Update") %>">
         <input type="hidden" name="<%= key %>" value="<%= Model.ID %>" />

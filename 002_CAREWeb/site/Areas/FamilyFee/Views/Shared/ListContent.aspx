@@ -1,11 +1,11 @@
 <%@ Page Language="VB" Inherits="System.Web.Mvc.ViewPage" %>
-<%-- Fee lines of any of the fee tables; each links its Edit, whose key is named after the line's type (familyFeeEntryID ...). --%>
+<%-- Fee lines of any of the fee tables; each links its Edit by the key its controller's Edit takes (familyFeeEntryID ...,
+     id for the projection's inherited Edit). --%>
 <table class="lines">
     <tr><th>ID</th><th>Family</th><th>Child</th><th>Program</th><th>Provider</th><th>Start</th><th>Stop</th><th>Rate</th><th>Units</th><th>Total</th><th></th></tr>
 <% Dim total As Decimal = 0
    For Each r In CType(Model, IEnumerable)
-       Dim t As String = r.GetType().Name
-       Dim key As String = Char.ToLower(t(0)) & t.Substring(1) & "ID"
+       Dim key As String = ViewContext.Controller.GetType().GetMethod("Edit").GetParameters()(0).Name
        total += CDec(r.Total) %>
     <tr><td><%= r.ID %></td><td><%= r.FamilyID %></td><td><%= r.ChildID %></td><td><%= r.ProgramID %></td><td><%= r.ProviderID %></td>
         <td><%= CDate(r.StartDate).ToString("MM/dd/yyyy") %></td><td><%= CDate(r.StopDate).ToString("MM/dd/yyyy") %></td>
