@@ -198,8 +198,12 @@ Public Class SetupScreenTests
         ' The rates page renders its listing (RateBookDetailRateListing), whose rows link the token actions.
         Dim rates = Site.GetPage("/Setup/RateBook/RateBookDetailRate?RateBookDetailID=" & detailID & "&EffectiveDate=01/01/2036&RateBookDetailDisplay=1")
         Dim Link = Function(action As String) WebUtility.HtmlDecode(Regex.Match(rates, "href=""(/Setup/RateBook/" & action & "\?TokenID=0.0000_24.0000&[^""]+)""").Groups(1).Value)
-        Assert.Contains("45.5", Site.GetPage(Link("ShowRateBookDetailRate")))
+        Dim shown = Site.GetPage(Link("ShowRateBookDetailRate"))
+        Assert.Contains("45.5", shown)
         Assert.Contains("name=""String_ID"" value=""0.0000_24.0000""", Site.GetPage(Link("EditDetailRate")))
+        ' The rate's page edits it through EditDetailRate as well; Delete(id) takes an Integer, so neither page offers it.
+        Assert.Contains("name=""String_ID"" value=""0.0000_24.0000""", Site.GetPage(WebUtility.HtmlDecode(Regex.Match(shown, "href=""(/Setup/RateBook/EditDetailRate\?TokenID=0.0000_24.0000&[^""]+)""").Groups(1).Value)))
+        Assert.DoesNotContain("/Setup/RateBook/Delete/0.0000_24.0000", rates & shown)
     End Sub
 
     <Fact>

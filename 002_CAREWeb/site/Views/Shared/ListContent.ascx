@@ -25,12 +25,13 @@
     ' familyID: the family of a list whose actions take it (FamilyNOA); Edit where the controller has one.
     Dim Row = Function(id As String) New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}, {"familyID", ViewContext.RouteData.Values("familyID")}}
     ' Rows keyed by a token (a text ID) open through the controller's actions that take it as TokenID (a rate book
-    ' detail's age brackets: ShowRateBookDetailRate, EditDetailRate), their other parameters from the row, else the request.
+    ' detail's age brackets: ShowRateBookDetailRate, EditDetailRate), their other parameters from the row, else the request;
+    ' a verb that no such action serves (Delete) is not offered for them, its action taking an Integer.
     Dim tokenKeyed = itemType IsNot Nothing AndAlso itemType.GetProperty(If(keyName, ""))?.PropertyType Is GetType(String)
     Dim tokenActions = ViewContext.Controller.GetType().GetMethods().Where(Function(m) tokenKeyed AndAlso m.GetParameters().Any(Function(q) q.Name = "TokenID")).ToList()
     Dim Link = Function(verb As String, item As Object, id As String) As String
                    Dim action = tokenActions.FirstOrDefault(Function(m) m.Name.StartsWith(verb))
-                   If action Is Nothing Then Return Url.Action(verb, Row(id))
+                   If action Is Nothing Then Return If(tokenKeyed, Nothing, Url.Action(verb, Row(id)))
                    Dim values As New RouteValueDictionary From {{"TokenID", id}}
                    For Each q In action.GetParameters().Where(Function(x) x.Name <> "TokenID")
                        Dim p = item.GetType().GetProperty(q.Name)
@@ -57,9 +58,10 @@
     <tr>
         <% For Each c In columns %><td><%= Html.Encode(Cell(item, c)) %></td><% Next %>
         <td>
-            <a href="<%= Link("Show", item, id) %>">Show</a>
-            <% If edits.Count > 0 Then %><a href="<%= Link("Edit", item, id) %>">Edit</a><% End If %>
-            <form data-call method="post" action="<%= Url.Action("Delete", Row(id)) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+            <% Dim shown = Link("Show", item, id), edited = If(edits.Count > 0, Link("Edit", item, id), Nothing), deleted = Link("Delete", item, id) %>
+            <% If shown IsNot Nothing Then %><a href="<%= shown %>">Show</a><% End If %>
+            <% If edited IsNot Nothing Then %><a href="<%= edited %>">Edit</a><% End If %>
+            <% If deleted IsNot Nothing Then %><form data-call method="post" action="<%= deleted %>" style="display:inline"><input type="submit" value="Delete" /></form><% End If %>
         </td>
     </tr>
     <% Next %>

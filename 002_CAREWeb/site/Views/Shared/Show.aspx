@@ -12,11 +12,20 @@
         Dim keyParam = CStr(ViewContext.RouteData.Values("controller")) & "ID"
         If Not ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = "Edit" AndAlso m.GetParameters().Any(Function(q) String.Equals(q.Name, keyParam, StringComparison.OrdinalIgnoreCase))) Then keyParam = "id"
         Dim row = New RouteValueDictionary From {{keyParam, id}, {"parentId", ViewData("parentId")}}
+        ' A record keyed by a token (a rate book's age bracket) is edited through the controller's action that takes it as
+        ' TokenID (EditDetailRate), its other parameters from the record, else the request; Delete takes an Integer: none.
+        Dim tokenEdit = If(TypeOf id Is String, ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name.StartsWith("Edit") AndAlso m.GetParameters().Any(Function(q) q.Name = "TokenID")), Nothing)
+        If tokenEdit IsNot Nothing Then
+            row = New RouteValueDictionary From {{"TokenID", id}}
+            For Each q In tokenEdit.GetParameters().Where(Function(x) x.Name <> "TokenID")
+                row(q.Name) = If(Model.GetType().GetProperty(q.Name) IsNot Nothing, Model.GetType().GetProperty(q.Name).GetValue(Model, Nothing), Request(q.Name))
+            Next
+        End If
     %>
     <% If id IsNot Nothing AndAlso Not {"", "0"}.Contains(id.ToString()) Then %>
     <p>
-        <a href="<%= Url.Action("Edit", row) %>">Edit</a>
-        <form data-call method="post" action="<%= Url.Action("Delete", row) %>" style="display:inline"><input type="submit" value="Delete" /></form>
+        <% If tokenEdit IsNot Nothing OrElse Not TypeOf id Is String Then %><a href="<%= Url.Action(If(tokenEdit?.Name, "Edit"), row) %>">Edit</a><% End If %>
+        <% If Not TypeOf id Is String Then %><form data-call method="post" action="<%= Url.Action("Delete", row) %>" style="display:inline"><input type="submit" value="Delete" /></form><% End If %>
     </p>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>
