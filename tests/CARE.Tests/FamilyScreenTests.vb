@@ -212,12 +212,19 @@ Public Class FamilyScreenTests
         Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyNOAFormatDALLAFEN'")
         Try
             Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
-                      "NOAText", "Referral", "FamilyNOATypeID", "2", "Referral", "true", "InitialApproval", "true")
+                      "NOAText", "Referral", "FamilyNOATypeID", "2", "Referral", "true", "InitialApproval", "true", "Recertification", "true")
             Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
             Dim links = Regex.Matches(Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & noa), "href=""(/CaseManagement/FamilyNOA[^""]*)""").Cast(Of Match)().
                 Select(Function(m) Net.WebUtility.HtmlDecode(m.Groups(1).Value)).ToList()
             Assert.Contains("name=""FamilyNOAID""", Site.GetPage(links.Single(Function(l) l.Contains("/ScheduleSelector/") AndAlso l.Contains("NOATypeID=2"))))
             Assert.Contains("name=""TrustlineRegistered""", Site.GetPage(links.Single(Function(l) l.Contains("selectedAction=InitialApproval&DALLAFENFormatID=8"))))
+            ' Only the forms that DisplayActionForm serves for the type and format are linked: none for Recertification
+            ' (type 2, format 8), none at all for a notice of type 5 (what Add gives).
+            Assert.DoesNotContain(links, Function(l) l.Contains("selectedAction=Recertification"))
+            Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
+                      "NOAText", "Income", "FamilyNOATypeID", "5", "InitialApproval", "true")
+            Dim income = CInt(Sql("SELECT max(""FamilyNOAID"") FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+            Assert.DoesNotContain("DisplayActionForm", Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & income))
             Dim referral = Site.GetPage(links.Single(Function(l) l.Contains("selectedNOATypeID=2&selectedAction=Referral")))
             Dim add = Regex.Match(referral, "href=""(/CaseManagement/FamilyNOA_DALLAFEN_TALREVAN_ST109/Add\?parentId=" & noa & ")""").Groups(1).Value
             Assert.Contains("name=""Providername""", Site.GetPage(add))
