@@ -114,8 +114,10 @@ Public Class UtilitiesScreenTests
         Dim mail = Directory.GetFiles(mailFolder).Select(Function(f) File.ReadAllText(f)).Single(Function(t) t.Contains("To: " & email))
         Dim temporary = Regex.Match(mail, "Your temporary password is: (.+)").Groups(1).Value.Trim()
 
+        ' Signing in goes through ForcePasswordChange (the login page's script), whose answer marks that it must be changed.
         Dim session As New CookieContainer
-        Assert.Contains("must be changed", Site.Fetch(session, "/Authentication/ForcePasswordChange?username=" & logon & "&password=" & Uri.EscapeDataString(temporary), Nothing))
+        Assert.Contains("/id=""forcechange""/.test(r.responseText)", Site.Fetch(session, "/Authentication/Login", Nothing))
+        Assert.Contains("id=""forcechange"">Your password has expired or must be changed", Site.Fetch(session, "/Authentication/ForcePasswordChange?username=" & logon & "&password=" & Uri.EscapeDataString(temporary), Nothing))
         Dim userID = Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon).ToString()
         Assert.Contains("The password was changed successfully!", Site.Fetch(session, "/Authentication/ChangePassword", SiteFixture.Form("UserID", userID, "CurentPassword", temporary, "Password", "Changed0ne")))
         SignIn(logon, "Changed0ne")

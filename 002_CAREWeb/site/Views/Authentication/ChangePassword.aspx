@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Change password</h2>
     <% If ViewData("ForcePassWordChange") Then %>
-    <p class="notice">Your password has expired or must be changed before you continue.</p>
+    <p class="notice" id="forcechange">Your password has expired or must be changed before you continue.</p>
     <% End If %>
     <% If ViewData("RequireStrongPswd") Then %>
     <p>The new password must be a strong password.</p>

@@ -22,9 +22,26 @@
         <input type="hidden" name="ReturnUrl" value="<%= Html.AttributeEncode(ViewData("ReturnUrl")) %>" />
         <input type="hidden" name="LicExpired" value="<%= Html.AttributeEncode(ViewData("LicExpired")) %>" />
         <input type="hidden" name="DaysFromExpiration" value="<%= Html.AttributeEncode(ViewData("DaysFromLicExpiration")) %>" />
-        <p><input type="submit" value="Sign in" />
-            <input type="submit" value="Change password" formmethod="get" formaction="<%= Url.Action("ForcePasswordChange", "Authentication", New With {.Area = ""}) %>" /></p>
+        <p><input type="submit" id="signin" value="Sign in" />
+            <input type="submit" id="changepassword" value="Change password" formmethod="get" formaction="<%= Url.Action("ForcePasswordChange", "Authentication", New With {.Area = ""}) %>" /></p>
     </form>
+    <script type="text/javascript">
+        // Sign in goes through ForcePasswordChange: a user whose password must be changed (a mailed temporary one, one
+        // marked so, or one expired) gets the change page it answers, wrong details its message; any other signs in.
+        document.getElementById("signin").form.addEventListener("submit", function (e) {
+            var form = e.target, change = document.getElementById("changepassword"), r = new XMLHttpRequest();
+            if (e.submitter === change) return;
+            e.preventDefault();
+            r.open("GET", change.getAttribute("formaction") + "?" + new URLSearchParams(new FormData(form)).toString());
+            r.onload = function () {
+                if (/id="forcechange"/.test(r.responseText)) { document.open(); document.write(r.responseText); document.close(); return; }
+                if (!/json/.test(r.getResponseHeader("Content-Type") || "")) { form.submit(); return; }
+                var note = document.getElementById("signinerror") || form.parentNode.insertBefore(document.createElement("div"), form);
+                note.id = "signinerror"; note.className = "medium_error"; note.textContent = JSON.parse(r.responseText).message;
+            };
+            r.send();
+        });
+    </script>
     <p class="version">Version <%= Html.Encode(TempData("Version")) %>
     <% If TempData("IsVersionConflict") Then %>
         (web application <%= Html.Encode(TempData("VersionWeb")) %>: the versions differ)
