@@ -22,7 +22,9 @@ INSERT INTO "aspnet_Membership" ("ApplicationId", "UserId", "Password", "Passwor
 VALUES ('76cd6666-69f9-4656-9e7b-e39d750cc7d9', 'c4a8e3f2-5b1d-4e6a-9f7c-2d8b0a1e3c51', 'CareAdmin1', 0, '', true, false,
     localtimestamp, localtimestamp, localtimestamp, '1754-01-01', 0, '1754-01-01', 0, '1754-01-01');
 INSERT INTO "aspnet_Roles" ("ApplicationId", "RoleId", "RoleName", "LoweredRoleName")
-VALUES ('76cd6666-69f9-4656-9e7b-e39d750cc7d9', '0b6f2d4e-8a3c-4f1b-b7e5-6c9d2a4f8e10', 'Administrator', 'administrator');
+VALUES ('76cd6666-69f9-4656-9e7b-e39d750cc7d9', '0b6f2d4e-8a3c-4f1b-b7e5-6c9d2a4f8e10', 'Administrator', 'administrator'),
+-- The role that the Security area's new user (Security/Group NewUser) joins besides its group's.
+       ('76cd6666-69f9-4656-9e7b-e39d750cc7d9', '5d2e7a91-3c4b-4f8e-a6d1-9b0c8e2f7a43', 'Default', 'default');
 INSERT INTO "aspnet_UsersInRoles" ("UserId", "RoleId") VALUES ('c4a8e3f2-5b1d-4e6a-9f7c-2d8b0a1e3c51', '0b6f2d4e-8a3c-4f1b-b7e5-6c9d2a4f8e10');
 
 -- Version, Patch and HotFix equal the site's appSettings Version, Patch and Hotfix.

@@ -97,8 +97,7 @@ Public Class PaymentScreenTests
         Assert.Contains("<span id=""GrandTotal"">1,080.00</span>", summary)
 
         Dim form = Site.GetPage(Area & "ProviderPaymentHistory/ShowExportForm?" & criteria)
-        Dim fields = String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).
-                                  Select(Function(m) m.Groups(1).Value & "=" & Uri.EscapeDataString(Net.WebUtility.HtmlDecode(m.Groups(2).Value))))
+        Dim fields = FormFields(form)
         Assert.Contains("""duplicate"":false", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/CheckDuplicateExport", fields))
         Assert.Contains("File exported successfully.", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/Export", fields))
         Dim exported = File.ReadAllText(exportFile)
@@ -107,6 +106,25 @@ Public Class PaymentScreenTests
 
         Site.Post(Area & "ProviderPaymentHistory/Void", "batchID", c.Batch, "voucherID", c.Voucher, "setVoid", "True", "dataSource", "1")
         Assert.Equal(2, CountOf(Site.GetPage(Area & "ProviderPaymentHistory/ShowSummary?" & criteria.Replace("Void=0", "Void=1")), "class=""voucher-row"""))
+    End Sub
+
+    ''' <summary>J089: the funding source transfer lists the payments that the history's criteria find, and its form
+    ''' (TransferFundingSource, with those criteria) moves them from their program to another.</summary>
+    <Fact>
+    Public Sub FundingSourceTransferMovesTheListedPaymentsToAnotherProgram()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        Dim other = PaymentCase.Scalar($"INSERT INTO ""tblProgram"" (""ProgramName"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"") VALUES ('U{c.Tag}', false, 0, false) RETURNING ""ProgramID""")
+        Dim criteria = $"DivisionID=0&ChildID={c.Child}&ProgramID={c.Program}&ProviderCategory=0&MethodOfPayment=0&Void=0&Exported=0&ExportedForDirectDeposit=0&Payee=2&FixedPayments=2&DisplayPreviouslyPrintedChecks=0&DataSource=1&VoucherDateFrom=12/1/2026&VoucherDateTo=12/31/2026"
+        Dim page = Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/FundingSourceTransfer", criteria)
+        Assert.Contains($"<td>T{c.Tag}</td>", page)
+        Dim form = Text.RegularExpressions.Regex.Match(page, "<form data-call method=""post"" action=""/ProviderPayment/ProviderPaymentHistory/TransferFundingSource"">.*?</form>", Text.RegularExpressions.RegexOptions.Singleline).Value
+        Assert.Contains("<input type=""text"" id=""VoucherDateFrom"" name=""VoucherDateFrom"" value=""12/1/2026"" />", form)
+        Dim fields = FormFields(form)
+        Assert.Contains($"TransferProgramID={c.Program}&", fields)
+        Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/TransferFundingSource", fields.Replace("TransferProgramIDTo=0", "TransferProgramIDTo=" & other.ToString())))
+        Assert.Equal(0L, PaymentCase.Scalar($"SELECT count(*) FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child} AND ""ProgramID"" <> {other}"))
     End Sub
 
     <Fact>
@@ -126,9 +144,12 @@ Public Class PaymentScreenTests
         Dim check = PaymentCase.Scalar($"SELECT ""CheckID"" FROM ""tblCheck"" WHERE ""BankAccountID"" = {bank} AND ""CheckNumber"" = {number}")
 
         Assert.Contains("Check Register", Site.GetPage(Area & "CheckRegister"))
-        Dim list = $"CheckRegister/ShowList?bankAccountID={bank}&checkDateFrom=12/1/2026&checkDateTo=12/31/2026&void=0&cleared=0&dataSource=1"
+        ' The checks are listed on the Check Register page, whose script calls their Void and Reconcile (they answer JSON).
+        Dim list = $"CheckRegister?bankAccountID={bank}&checkDateFrom=12/1/2026&checkDateTo=12/31/2026&void=0&cleared=0&dataSource=1"
         Dim page = Site.GetPage(Area & list)
         Assert.Contains($"<td>{number}</td><td>Provider T{c.Tag}</td>", page)
+        Assert.Contains("src=""/Scripts/care.js""", page)
+        Assert.Contains("<form data-call method=""post"" action=""/ProviderPayment/CheckRegister/Void"">", page)
         Assert.Contains("<span id=""NonReconciledTotal"">1,080.00</span>", page)
         Assert.Contains($"""nextNumber"":{number + 1}", Site.GetPage(Area & $"CheckRegister/NextCheckNumber?bankAccountID={bank}"))
 
@@ -170,6 +191,12 @@ Public Class PaymentScreenTests
             PaymentCase.Scalar($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{format}' WHERE ""OptionName"" = 'DirectDepositExportFormat'")
         End Try
     End Sub
+
+    ''' <summary>A form's fields that carry a value, as the browser posts them.</summary>
+    Private Shared Function FormFields(form As String) As String
+        Return String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).
+                                  Select(Function(m) m.Groups(1).Value & "=" & Uri.EscapeDataString(Net.WebUtility.HtmlDecode(m.Groups(2).Value))))
+    End Function
 
     Private Shared Function CountOf(text As String, part As String) As Integer
         Return (text.Length - text.Replace(part, "").Length) \ part.Length

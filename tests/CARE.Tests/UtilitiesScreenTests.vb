@@ -55,6 +55,42 @@ Public Class UtilitiesScreenTests
         Assert.False(CBool(Sql("SELECT ""CanView"" FROM ""tlnkSecurity"" WHERE ""SecurityID"" = @p0", CInt(right))))
     End Sub
 
+    ''' <summary>J345, J347: any group's rights show on the Security page (its script running), whose group and user forms
+    ''' open in place and call their actions from it.</summary>
+    <Fact>
+    Public Sub TheSecurityPageShowsAnyGroupAndOpensItsFormsInPlace()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim userID = Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", NewUser(groupID, Nothing))
+        Dim page = Site.GetPage("/Utilities/Security?groupName=" & groupName)
+        Assert.Contains("<h3>Group " & groupName & "</h3>", page)
+        Assert.Contains("src=""/Scripts/care.js""", page)
+        Assert.Contains("<form data-call method=""get"" action=""/Utilities/Group/NewGroup"">", page)
+        Assert.Contains("<form data-call method=""get"" action=""/Utilities/Group/CopyGroupRights"">", page)
+        Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Security/UserSettings""><input type=""hidden"" name=""id"" value=""{userID}"" />", page)
+        Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Group/Edit""><input type=""hidden"" name=""Id"" value=""{groupID}"" />", page)
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/Group/Edit"">", Site.GetPage("/Utilities/Group/Edit?Id=" & groupID))
+        Assert.Equal("True", Site.Post("/Utilities/Group/Edit", "Id", groupID.ToString(), "Name", groupName & "e", "DisplayLicenseExpirationNotice", "false"))
+        Assert.Equal(groupName & "e", Sql("SELECT ""GroupName"" FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
+    End Sub
+
+    ''' <summary>J356: the Security area's page opens its new user, group, copy and user forms in place; a new user of a
+    ''' group joins it and the Default role.</summary>
+    <Fact>
+    Public Sub TheSecurityAreaOpensItsFormsInPlaceAndAddsAUser()
+        Dim page = Site.GetPage("/Security/Group/Show?rolename=Administrator")
+        For Each action In {"NewUser""><input type=""hidden"" name=""rolename"" value=""Administrator"" />", "NewGroup"">", "CopyGroupRights"">", "UserSettings""><input type=""hidden"" name=""id"" value=""1"" />"}
+            Assert.Contains("<form data-call method=""get"" action=""/Security/Group/" & action, page)
+        Next
+        Assert.Contains("<form data-call method=""post"" action=""/Security/Group/NewUser"">", Site.GetPage("/Security/Group/NewUser?rolename=Administrator"))
+        Dim logon = "user" & TestData.UniqueText()
+        Assert.Equal("True", Site.Post("/Security/Group/NewUser", "Role", "Administrator", "UserName", logon, "Password", "Passw0rd1", "Firstname", "New",
+                                       "Lastname", logon, "ForcePasswordChange", "false", "PasswordExpirationDays", "0"))
+        Assert.Equal(1, CInt(Sql("SELECT ""GroupID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon)))
+        SignIn(logon, "Passw0rd1")
+    End Sub
+
     <Fact>
     Public Sub AGroupWithUsersIsNotDeleted()
         Dim groupName = "group" & TestData.UniqueText()
@@ -198,6 +234,8 @@ Public Class UtilitiesScreenTests
         Dim fromID = NewSpecialist()
         Dim toID = NewSpecialist()
         Sql("INSERT INTO ""tlnkFamilySpecialist"" (""FamilyID"", ""SpecialistID"", ""PrimarySpecialist"") VALUES (@p0, @p1, true)", familyID, fromID)
+        ' The page's transfer form is called from the page (the action answers a Boolean).
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/Transfer"" id=""TransferForm"">", Site.GetPage("/Utilities/SpecialistTransfer"))
         Assert.Contains("""ID"":" & familyID, Site.GetPage("/Utilities/SpecialistTransfer/ReinitializeFamilyList?SpecialistID=" & fromID & "&TermOption=0&TermDate=&TypeID=1"))
         Assert.Equal("True", Site.Post("/Utilities/SpecialistTransfer/Transfer", "FromSpecialist", fromID.ToString(), "ToSpecialist", toID.ToString(), "IDs", familyID.ToString(), "TypeID", "1"))
         Assert.Equal(toID, CInt(Sql("SELECT ""SpecialistID"" FROM ""tlnkFamilySpecialist"" WHERE ""FamilyID"" = @p0", familyID)))

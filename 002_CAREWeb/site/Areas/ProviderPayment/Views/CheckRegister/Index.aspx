@@ -1,7 +1,7 @@
 <%@ Page Title="Check Register" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Check Register</h2>
-    <form method="get" action="<%= Url.Action("ShowList") %>">
+    <form method="get" action="<%= Url.Action("Index") %>">
         <label>Check number from <input type="text" name="checkNumberFrom" /></label>
         <label>to <input type="text" name="checkNumberTo" /></label>
         <label>Provider <input type="text" name="providerID" /></label>
@@ -19,4 +19,6 @@
        <%= Html.ActionLink("Funding source transfer", "FundingSourceTransfer") %> | <%= Html.ActionLink("Print register", "ShowCriteriaForm") %> |
        <%= Html.ActionLink("Export", "ShowExportForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %></p>
     <form data-call method="post" action="<%= Url.Action("PostGarnishment") %>"><input type="submit" value="Post garnishments" /></form>
+    <%-- The checks the criteria find, listed on this page (its Void and Reconcile are called from it). --%>
+    <% If Request.QueryString("bankAccountID") IsNot Nothing Then Html.RenderAction("ShowList") %>
 </asp:Content>

@@ -8,7 +8,7 @@
         <td><%= Html.Encode(item.Void) %></td><td><%= Html.Encode(item.Reconciled) %></td><td><%= String.Format("{0:N2}", item.Total) %></td>
         <td>
             <%= Html.ActionLink("Detail", "Detail", New With {.CheckID = item.CheckID, .dataSource = ViewData("DataSource"), .BankCode = item.BankAccountCode, .CheckNumber = item.CheckNumber, .PayeeName = item.PayeeName, .CheckDate = item.CheckDate.ToShortDateString(), .PrintDate = item.CheckPrintedDate.ToShortDateString()}) %>
-            <form method="post" action="<%= Url.Action("Void") %>"><input type="hidden" name="CheckID" value="<%= item.CheckID %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" /><input type="submit" value="Void" /></form>
+            <form data-call method="post" action="<%= Url.Action("Void") %>"><input type="hidden" name="CheckID" value="<%= item.CheckID %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" /><input type="submit" value="Void" /></form>
             <form data-call method="post" action="<%= Url.Action("Reconcile") %>"><input type="hidden" name="CheckID" value="<%= item.CheckID %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" />
                 <input type="hidden" name="IsReconcile" value="<%= (item.Reconciled <> "Yes").ToString() %>" /><input type="submit" value="<%= If(item.Reconciled = "Yes", "Unreconcile", "Reconcile") %>" /></form>
         </td>

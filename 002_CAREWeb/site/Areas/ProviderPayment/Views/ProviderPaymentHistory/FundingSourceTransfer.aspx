@@ -8,4 +8,18 @@
         <% Next %>
     </table>
     <p>Total <%= String.Format("{0:N2}", ViewData("ListingTotal")) %></p>
+    <%-- The transfer (TransferFundingSource): the listed payments of one program, exported between the export dates
+         where given, move to another; the criteria that listed them go with it. --%>
+    <% Dim shown = {"VoucherDateFrom", "VoucherDateTo"} %>
+    <form data-call method="post" action="<%= Url.Action("TransferFundingSource") %>">
+        <% For Each key In Request.Form.AllKeys.Where(Function(k) Not shown.Contains(k, StringComparer.OrdinalIgnoreCase)) %>
+        <input type="hidden" name="<%= Html.AttributeEncode(key) %>" value="<%= Html.AttributeEncode(Request.Form(key)) %>" />
+        <% Next %>
+        <label>Voucher date from <input type="text" id="VoucherDateFrom" name="VoucherDateFrom" value="<%= Html.AttributeEncode(Request.Form("VoucherDateFrom")) %>" /></label>
+        <label>to <input type="text" id="VoucherDateTo" name="VoucherDateTo" value="<%= Html.AttributeEncode(Request.Form("VoucherDateTo")) %>" /></label>
+        <label>Exported from <input type="text" name="ExportStartDate" /></label> <label>to <input type="text" name="ExportStopDate" /></label>
+        <label>From program <input type="text" name="TransferProgramID" value="<%= Html.AttributeEncode(Request.Form("ProgramID")) %>" /></label>
+        <label>To program <input type="text" name="TransferProgramIDTo" value="0" /></label>
+        <input type="submit" value="Transfer" />
+    </form>
 </asp:Content>

@@ -3,9 +3,9 @@
     <tr><th>Object</th><th>View</th><th>Add</th><th>Edit</th><th>Delete</th></tr>
     <% For Each p In If(ViewData("Permissions"), New List(Of Object))
            Dim rights As New Dictionary(Of String, Boolean) From {{"View", p.View}, {"Add", p.Add}, {"Edit", p.Edit}, {"Delete", p.Delete}} %>
-    <tr><td><%= Html.ActionLink(CStr(p.Name), "ObjectDescription", New With {.securityID = p.ID}) %></td>
+    <tr><td><form data-call method="get" action="<%= Url.Action("ObjectDescription") %>"><input type="hidden" name="securityID" value="<%= p.ID %>" /><input type="submit" value="<%= Html.AttributeEncode(p.Name) %>" /></form></td>
         <% For Each r In rights %>
-        <td><%= Html.ActionLink(If(r.Value, "Yes", "No"), "Update", New With {.checked = Not r.Value, .value = p.ID, .type = r.Key}) %></td>
+        <td><form data-call method="get" action="<%= Url.Action("Update") %>"><input type="hidden" name="checked" value="<%= Not r.Value %>" /><input type="hidden" name="value" value="<%= p.ID %>" /><input type="hidden" name="type" value="<%= r.Key %>" /><input type="submit" value="<%= If(r.Value, "Yes", "No") %>" /></form></td>
         <% Next %>
     </tr>
     <% Next %>

@@ -13,15 +13,17 @@
         <% Next %>
         </select> <input type="submit" value="Show" />
     </form>
-    <p><%= Html.ActionLink("New user", "NewUser", New With {.rolename = ViewData("Role")}) %> | <%= Html.ActionLink("New group", "NewGroup") %> |
-       <%= Html.ActionLink("Copy group rights", "CopyGroupRights") %></p>
+    <%-- The forms open in place (care.js shows the form that the action answers). --%>
+    <form data-call method="get" action="<%= Url.Action("NewUser") %>"><input type="hidden" name="rolename" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="New user" /></form>
+    <form data-call method="get" action="<%= Url.Action("NewGroup") %>"><input type="submit" value="New group" /></form>
+    <form data-call method="get" action="<%= Url.Action("CopyGroupRights") %>"><input type="submit" value="Copy group rights" /></form>
     <form data-call method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Grant all" /></form>
     <form data-call method="post" action="<%= Url.Action("RevokeAll") %>"><input type="hidden" name="RoleName" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Revoke all" /></form>
     <form data-call method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="rolename" value="<%= Html.AttributeEncode(ViewData("Role")) %>" /><input type="submit" value="Delete group" /></form>
     <h3>Users</h3>
     <ul>
     <% For Each u In ViewData("users") %>
-        <li><%= Html.ActionLink(CStr(u.Username), "UserSettings", New With {.id = u.UserID}) %></li>
+        <li><form data-call method="get" action="<%= Url.Action("UserSettings") %>"><input type="hidden" name="id" value="<%= u.UserID %>" /><input type="submit" value="<%= Html.AttributeEncode(u.Username) %>" /></form></li>
     <% Next %>
     </ul>
     <h3>Rights</h3>

@@ -3,7 +3,7 @@
 <div id="GroupPermissions">
     <h3>Group <%= Html.Encode(ViewData("Group")) %></h3>
     <% If grp IsNot Nothing Then %>
-    <p><%= Html.ActionLink("Edit group", "Edit", "Group", New With {.Id = grp.ID}, Nothing) %></p>
+    <form data-call method="get" action="<%= Url.Action("Edit", "Group") %>"><input type="hidden" name="Id" value="<%= grp.ID %>" /><input type="submit" value="Edit group" /></form>
     <form data-call method="post" action="<%= Url.Action("DeleteGroup") %>"><input type="hidden" name="id" value="<%= grp.ID %>" /><input type="submit" value="Delete group" /></form>
     <% End If %>
     <form data-call method="post" action="<%= Url.Action("GrantAll") %>"><input type="hidden" name="groupName" value="<%= Html.AttributeEncode(ViewData("Group")) %>" /><input type="submit" value="Grant all" /></form>
@@ -12,7 +12,7 @@
     <table>
         <tr><th>Logon</th><th>Name</th><th></th></tr>
         <% For Each u As CAREData.UserRepository.UserByRole In If(ViewData("Users"), New List(Of CAREData.UserRepository.UserByRole)) %>
-        <tr><td><%= Html.ActionLink(u.Logon, "UserSettings", New With {.id = u.ID}) %></td><td><%= Html.Encode(u.LastName & ", " & u.FirstName) %></td>
+        <tr><td><form data-call method="get" action="<%= Url.Action("UserSettings") %>"><input type="hidden" name="id" value="<%= u.ID %>" /><input type="submit" value="<%= Html.AttributeEncode(u.Logon) %>" /></form></td><td><%= Html.Encode(u.LastName & ", " & u.FirstName) %></td>
             <td><form data-call method="post" action="<%= Url.Action("DeleteUser") %>"><input type="hidden" name="id" value="<%= u.ID %>" /><input type="submit" value="Delete user" /></form></td></tr>
         <% Next %>
     </table>

@@ -10,15 +10,18 @@
            Current active users: <span id="CurrentActiveUsers"><%= Html.Encode(ViewData("CurrentActiveUsers")) %></span></p>
     </form>
     <h3>Groups</h3>
-    <form method="get" action="<%= Url.Action("Permissions") %>">
+    <% Dim shown As String = If(String.IsNullOrEmpty(Request.QueryString("groupName")), ViewData("Group"), Request.QueryString("groupName")) %>
+    <form method="get" action="<%= Url.Action("Index") %>">
         <select name="groupName">
         <% For Each g As CAREData.Group In ViewData("Groups") %>
-            <option value="<%= Html.AttributeEncode(g.Name) %>"<%= If(g.Name = ViewData("Group"), " selected=""selected""", "") %>><%= Html.Encode(g.Name) %></option>
+            <option value="<%= Html.AttributeEncode(g.Name) %>"<%= If(g.Name = shown, " selected=""selected""", "") %>><%= Html.Encode(g.Name) %></option>
         <% Next %>
         </select>
         <input type="submit" value="Show rights" />
     </form>
-    <p><%= Html.ActionLink("New group", "NewGroup", "Group") %> | <%= Html.ActionLink("Copy group rights", "CopyGroupRights", "Group") %> |
-       <%= Html.ActionLink("Users", "Index", "User") %> | <%= Html.ActionLink("Group right criteria", "GroupRightCriteria") %></p>
-    <% Html.RenderPartial("GroupPermissions") %>
+    <%-- The group's forms open in place (care.js shows the form that the action answers). --%>
+    <form data-call method="get" action="<%= Url.Action("NewGroup", "Group") %>"><input type="submit" value="New group" /></form>
+    <form data-call method="get" action="<%= Url.Action("CopyGroupRights", "Group") %>"><input type="submit" value="Copy group rights" /></form>
+    <p><%= Html.ActionLink("Users", "Index", "User") %> | <%= Html.ActionLink("Group right criteria", "GroupRightCriteria") %></p>
+    <% If shown = ViewData("Group") Then Html.RenderPartial("GroupPermissions") Else Html.RenderAction("Permissions", New With {.groupName = shown}) %>
 </asp:Content>

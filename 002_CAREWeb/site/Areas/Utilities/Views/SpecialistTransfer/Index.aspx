@@ -1,7 +1,7 @@
 <%@ Page Title="Specialist transfer" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Specialist transfer</h2>
-    <form method="post" action="<%= Url.Action("Transfer") %>" id="TransferForm">
+    <form data-call method="post" action="<%= Url.Action("Transfer") %>" id="TransferForm">
         <p><label for="FromSpecialist">From specialist</label> <select id="FromSpecialist" name="FromSpecialist"></select>
            <label for="TypeID">Families</label> <select id="TypeID" name="TypeID"><option value="1">Primary specialist</option><option value="2">Any specialist</option></select>
            <label for="TermOption">Terminated</label> <select id="TermOption" name="TermOption"><option value="0">All families</option><option value="1">Leave out those terminated before</option><option value="2">Only those terminated before</option></select>
