@@ -15,7 +15,7 @@ Public Class AttendanceFeeScreenTests
 
     ''' <summary>The fields a page's first form posts: inputs with their values (checkboxes when checked) and each
     ''' select's chosen option.</summary>
-    Private Shared Function FormFields(page As String) As String()
+    Friend Shared Function FormFields(page As String) As String()
         Dim form = Regex.Match(page, "<form[^>]*>(.*?)</form>", RegexOptions.Singleline).Groups(1).Value
         Dim fields As New List(Of String)
         For Each m As Match In Regex.Matches(form, "<input([^>]*)/?>")
@@ -28,6 +28,22 @@ Public Class AttendanceFeeScreenTests
             fields.Add(m.Groups(1).Value) : fields.Add(If(chosen.Success, chosen, Regex.Match(m.Groups(2).Value, "<option value=""([^""]*)""")).Groups(1).Value)
         Next
         Return fields.ToArray()
+    End Function
+
+    ''' <summary>A child's attendance of the days on the monthly attendance screen: calculated from the schedule, each
+    ''' absence (day, absence type, total hours) set on its day, submitted; the screen's answer.</summary>
+    Friend Shared Function EnterAttendance(site As SiteFixture, childID As Integer, providerID As Integer, startDate As String, stopDate As String,
+                                           ParamArray absences As Object()) As String
+        Dim criteria = {"ChildID", childID.ToString(), "ProviderID", providerID.ToString(), "StartDate", startDate, "StopDate", stopDate, "View", "1", "AttView", "1"}
+        site.Post("/AttendanceTracking/AttendanceEntry/CalculateAttendance", criteria)
+        Dim grid = site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
+        Dim fields = FormFields(grid)
+        For i = 0 To absences.Length - 1 Step 3
+            Dim id = Regex.Match(grid, "<td>" & absences(i).ToString() & " \w+</td>.*?name=""AbsenceTypeID_(\d+)""", RegexOptions.Singleline).Groups(1).Value
+            fields(Array.IndexOf(fields, "AbsenceTypeID_" & id) + 1) = absences(i + 1).ToString()
+            fields(Array.IndexOf(fields, "TotalHours_" & id) + 1) = absences(i + 2).ToString()
+        Next
+        Return site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", fields)
     End Function
 
     Private Shared Function Value(page As String, id As String) As String

@@ -1,5 +1,5 @@
 -- Rows of one test world for the report tests (ReportsATests.vb); __T__ is replaced by a unique tag. A provider with a
--- classroom, a program, a specialist, a family in division 1 with one child scheduled all of 2026, two days of
+-- classroom, a program, a specialist, a family in division 1 with one child scheduled all of 2026 (Monday to Friday), two days of
 -- attendance (8 and 5 hours) and an excused absence in February, provider payments, family invoices and receipts,
 -- an attendance sheet with its status, a bank account, a billing category and an audit entry. Keys come as the
 -- program makes them: the spGetNextID counters (and identities) for provider, family, child and schedule, the identities
@@ -50,6 +50,7 @@ BEGIN
     INSERT INTO "tblScheduleDetail" ("ScheduleID", "PaymentTypeID", "ProgramID", "Hours", "FullTimeRate",
         "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
     VALUES (sch, pt, prog, 8, 50, false, false, false, false, false, false, false, false);
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID") SELECT "ScheduleDetailID", g FROM "tblScheduleDetail", generate_series(2, 6) g WHERE "ScheduleID" = sch;
     -- One absence type for every data set: its key is a byte, and each test loads this data.
     abt := (SELECT "AbsenceTypeID" FROM "tlkpAbsenceType" WHERE "AbsenceType" = 'Ill' LIMIT 1);
     IF abt IS NULL THEN

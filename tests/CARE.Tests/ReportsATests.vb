@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Text
+Imports System.Text.RegularExpressions
 Imports CAREData
 
 ''' <summary>
@@ -100,6 +101,39 @@ Public Class ReportsATests
         AssertPdf(Report("/Reports/AverageDailyAttendanceReport/DisplayReport", criteria), "Program " & T, "1.00")
     End Sub
 
+    ''' <summary>Beside the world's Monday–Friday child, a Monday/Wednesday/Friday one made on the child and schedule screens;
+    ''' April 2026 entered on the attendance screen: hers submitted with an excused and an unexcused absence, his left
+    ''' working with an excused absence whose hours stayed (the logic check keeps it from being submitted).</summary>
+    <Fact>
+    Public Sub J095_J110_DaysAreTheSchedulesAndAbsencesEnteredOnTheAttendanceScreenCount()
+        Dim mia = ChildProviderData.NewChild(Site, Fam, "Mia" & T)
+        Dim schedule = ChildProviderData.NewSchedule(Site, mia, Prov, "01/01/2026")
+        Dim route = "/CaseManagement/Schedule/" & schedule & "/Enrollment/"
+        Site.Post(route & "0/Create/C" & T, "ScheduleID", schedule.ToString(), "PaymentTypeID", Sql("SELECT ""PaymentTypeID"" FROM ""tlkpPaymentType"" WHERE ""PaymentTypeCode"" = 'C" & T & "'").ToString(),
+                  "ProgramID", Prog.ToString(), "StartTime", "08:00", "StopTime", "16:00", "Hours", "8", "WeeklyHours", "24", "FullTimeRate", "50", "Monday", "true", "Wednesday", "true", "Friday", "true")
+        Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
+        Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill'")
+        Dim up = Sql("SELECT coalesce(min(""AbsenceTypeID""), 0) FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'No show'")
+        If up = 0 Then up = Sql("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"", ""AbsenceTypeCode"", ""Excused"", ""AbsenceTypeInactive"") VALUES ('No show', 'N', false, false) RETURNING ""AbsenceTypeID""")
+        AttendanceFeeScreenTests.EnterAttendance(Site, mia, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0, "04/15/2026", up, 0)
+        Assert.Contains("""success"":""-2""", AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/07/2026", ill, 8))
+        ' April: 22 weekdays and 13 Mondays, Wednesdays and Fridays; each row's enrolled, present, excused and unexcused days
+        ' first, its CDEs (full-time days) and the days of the month it was not enrolled last.
+        Dim april = Texts(Report("/Reports/AttendanceSummaryReport/DisplayReport", "DivisionID", "0", "StartDate", "04/01/2026", "StopDate", "04/30/2026", "ProviderID", Prov.ToString()))
+        Assert.Contains("Kid" & T & ", Kim 22 21 1 P" & T & " 0 22 21 0 0 0 21.00 0 8", april)
+        Assert.Contains("Tester, Mia" & T & " 13 11 1 P" & T & " 0 12 11 0 0 1 11.00 1 17", april)
+        ' To the 10th: 8 and 5 days, one excused absence each.
+        Dim early = Texts(Report("/Reports/ADAComplianceReport/DisplayReport", "DivisionID", "0", "StartDate", "04/01/2026", "StopDate", "04/10/2026", "ProviderID", Prov.ToString(), "DataSource", "1"))
+        Assert.Contains("Kid" & T & ", Kim P" & T & " 8 8 7 1 0 8 7 0 0 0 7 0 2 87.5%", early)
+        Assert.Contains("Tester, Mia" & T & " P" & T & " 5 5 4 1 0 5 4 0 0 0 4 0 5 80%", early)
+    End Sub
+
+    ''' <summary>The texts a PDF shows, in the order it draws them, a space between.</summary>
+    Friend Shared Function Texts(file As String) As String
+        Assert.Contains("%PDF", file)
+        Return String.Join(" ", Regex.Matches(file, "\(([^)]*)\) Tj").Cast(Of Match)().Select(Function(m) m.Groups(1).Value))
+    End Function
+
     <Fact>
     Public Sub J096_AdmissionAgreementLayouts()
         For Each layout In {"1", "2", "3"}
@@ -149,6 +183,20 @@ Public Class ReportsATests
         Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "02/28/2026"}
         AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "5.0000")
         AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria), "08:00 AM-04:00 PM", "Ill", "13.0000")
+    End Sub
+
+    ''' <summary>April submitted on the attendance screen, 8 hours a weekday but an absence on the 8th: the payment entry
+    ''' calendar shows its hours, for the month and to the 10th.</summary>
+    <Fact>
+    Public Sub J105_PaymentEntryCalendarShowsSubmittedAttendance()
+        Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill'")
+        AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0)
+        Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "04/01/2026", "StopDate", "04/30/2026"}
+        Dim april = Texts(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria))
+        Assert.Contains("Tue 4/7/2026 12:00:00 AM 8.0000 0 8.0000 0.00 Ill Wed 4/8/2026 12:00:00 AM 0.0000 0 0.0000", april)
+        Assert.Contains("168.0000 Calculation Grand Total 168.0000", april)
+        criteria(7) = "04/10/2026"
+        Assert.Contains("56.0000 Calculation Grand Total 56.0000", Texts(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria)))
     End Sub
 
     <Fact>

@@ -20,7 +20,6 @@ DECLARE
     pt int := (SELECT coalesce(max("PaymentTypeID"), 0) + 1 FROM "tlkpPaymentType");
     ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
     ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
-    att int := (SELECT coalesce(max("AttendanceID"), 0) + 1 FROM "tblAttendance");
     -- One absence type serves every test (its key is a byte).
     abt int := (SELECT min("AbsenceTypeID") FROM "tlkpAbsenceType" WHERE "AbsenceType" = 'Ill (reports-c)');
     grp int := (SELECT coalesce(max("GroupID"), 0) + 1 FROM "tlkpGroup");
@@ -62,8 +61,8 @@ BEGIN
         "StartTime", "StopTime", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee")
     VALUES ((SELECT coalesce(max("ScheduleDetailID"), 0) + 1 FROM "tblScheduleDetail"), sch, pt, rt, prog, 8, 987.65,
         '1899-12-30 08:00', '1899-12-30 16:00', false, false, false, false, false, false, false, false);
-    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailDayID", "ScheduleDetailID", "DayID")
-    SELECT (SELECT coalesce(max("ScheduleDetailDayID"), 0) FROM "tlnkScheduleDetailDay") + d, (SELECT max("ScheduleDetailID") FROM "tblScheduleDetail"), d + 1
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
+    SELECT (SELECT max("ScheduleDetailID") FROM "tblScheduleDetail"), d + 1
     FROM generate_series(1, 5) d;
     INSERT INTO "tblFamilyIncomeFeeHistory" ("IncomeFeeID", "FamilyID", "IncomeAssessment", "EffectiveDate", "FamilyFeeEffectiveDate", "Size", "FoodProgramSize",
         "IncomeTotal", "FamilyFeeType", "WaiveFee", "WaiveFoodProgramEligibility", "InitialStateMedian")
@@ -76,10 +75,10 @@ BEGIN
     INSERT INTO "tsysFamilyFee" ("FamilyFeeID", "FamilySize", "FamilyIncome", "EffectiveDate", "Percentile", "FTFee", "PTFee")
     SELECT (SELECT coalesce(max("FamilyFeeID"), 0) + 1 FROM "tsysFamilyFee"), 13, 4000, '2025-07-01', 0, 12.34, 6.17
     WHERE NOT EXISTS (SELECT 1 FROM "tsysFamilyFee" WHERE "FamilySize" = 13 AND "FamilyIncome" = 4000);
-    INSERT INTO "tblAttendance" ("AttendanceID", "ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "TotalHours", "PaymentTypeID",
+    INSERT INTO "tblAttendance" ("ChildID", "ProviderID", "ClassroomID", "AttendanceDate", "TotalHours", "PaymentTypeID",
         "Breakfast", "Lunch", "Snack", "Dinner")
-    VALUES (att, kid, prov, cls, '2026-03-02', 8, pt, false, false, false, false), (att + 1, kid, prov, cls, '2026-03-03', 5, pt, false, false, false, false),
-           (att + 2, kid, prov, cls, '2026-02-02', 8, pt, false, false, false, false);
+    VALUES (kid, prov, cls, '2026-03-02', 8, pt, false, false, false, false), (kid, prov, cls, '2026-03-03', 5, pt, false, false, false, false),
+           (kid, prov, cls, '2026-02-02', 8, pt, false, false, false, false);
     IF abt IS NULL THEN
         INSERT INTO "tlkpAbsenceType" ("AbsenceType", "AbsenceTypeCode", "Excused", "AbsenceTypeInactive") VALUES ('Ill (reports-c)', 'I', true, false)
         RETURNING "AbsenceTypeID" INTO abt;

@@ -287,9 +287,9 @@ Public Class ReportsCTests
         Site.Post("/Reports/" & controller & "/SaveAccounting/1", {"FiscalYear", "07/01/2025", "ProgramGroupID", "0"}.Concat(accounting).ToArray())
     End Sub
 
-    ''' <summary>The criteria of the FENVARIO reports for our provider in March 2026; DataSource 0 counts the days scheduled, 1 those attended.</summary>
-    Private Function Fenvario(controller As String, action As String, dataSource As String) As String
-        Return Report("/Reports/" & controller & "/" & action, "DivisionID", "1", "StartDate", "03/01/2026", "StopDate", "03/31/2026", "AgencyOwnedCenter", "1",
+    ''' <summary>The criteria of the FENVARIO reports for our provider (in March 2026 unless dates are given); DataSource 0 counts the days scheduled, 1 those attended.</summary>
+    Private Function Fenvario(controller As String, action As String, dataSource As String, Optional startDate As String = "03/01/2026", Optional stopDate As String = "03/31/2026") As String
+        Return Report("/Reports/" & controller & "/" & action, "DivisionID", "1", "StartDate", startDate, "StopDate", stopDate, "AgencyOwnedCenter", "1",
                       "ProgramGroupID", "0", "ProgramID", "0", "ProviderID", Prov.ToString(), "ClassroomID", "0", "DataSource", dataSource, "ChildID", "0",
                       "Certified", "2", "TANF", "2", "SortBy", "0", "GroupByClassroom", "0")
     End Function
@@ -310,6 +310,21 @@ Public Class ReportsCTests
         Next
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/FENVARIO8501DORTANORReport/DisplayReport", "DivisionID", "1",
                         "StartDate", "03/31/2026", "StopDate", "03/01/2026", "AgencyOwnedCenter", "1", "DataSource", "0"))
+    End Sub
+
+    ''' <summary>April submitted on the attendance screen, an absence on the 8th: the fiscal report and its detail listing
+    ''' count its attended days, for the month and to the 10th.</summary>
+    <Fact>
+    Public Sub J166_J167_SubmittedAttendanceCounts()
+        Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill (reports-c)'")
+        AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0)
+        ' Attended: 3 days before April in the fiscal year (working), 21 of April's 22 weekdays (submitted, 8 hours each), 7 to the 10th.
+        For Each c In {"FENVARIO8501DORTANORReport", "FENVARIO8501Report"}
+            For Each period In {({"04/30/2026", "1 3 21 24 24", " 168.0000 0 0 0 21 0 0 21 "}), ({"04/10/2026", "1 3 7 10 10", " 56.0000 0 0 0 7 0 0 7 "})}
+                Assert.Contains(period(1), ReportsATests.Texts(Fenvario(c, "DisplayReport", "1", "04/01/2026", period(0))))
+                Assert.Contains("Kid" & T & ", Kim" & period(2), ReportsATests.Texts(Fenvario(c, "DisplayDetailReport", "1", "04/01/2026", period(0))))
+            Next
+        Next
     End Sub
 
     <Fact>

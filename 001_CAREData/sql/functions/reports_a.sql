@@ -28,10 +28,12 @@ LANGUAGE sql STABLE AS $$
     FROM "tlkpBillingCategory" b ORDER BY b."BillingCategoryCode"
 $$;
 
--- Each scheduled weekday of each child's schedules in [s, e] that the criteria select, with the day's attendance
--- (hours, meals, manual entry) or its absence. A day's program is the attendance's, else the schedule's.
+-- Each scheduled day (a week day of the schedule's details, tlnkScheduleDetailDay) of each child's schedules in [s, e]
+-- that the criteria select, with the day's attendance (hours, manual entry) and its absence. Attendance entry writes
+-- a row for every day, absent days included: a day is attended when its row has hours and no absence is recorded.
+-- A day's program is the attendance's, else the schedule's. src 0 reads working and submitted attendance alike.
 CREATE OR REPLACE FUNCTION "rptaAttendanceDays"(s timestamp, e timestamp, div double precision, spec double precision,
-    prov double precision, cls double precision, pg double precision, prog double precision, src integer DEFAULT 1)
+    prov double precision, cls double precision, pg double precision, prog double precision, src integer DEFAULT 0)
 RETURNS TABLE (d date, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ClassroomID" integer,
                "ProgramID" integer, "ScheduleID" integer, "Hours" numeric, "Attended" boolean, "AbsenceTypeID" smallint,
                "Excused" boolean, "ManualEntry" boolean, "CareTimeID" integer)
@@ -47,19 +49,22 @@ LANGUAGE sql STABLE AS $$
                EXISTS (SELECT 1 FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID" AND x."ManualEntry")
         FROM "tblAttendanceHistory" a WHERE coalesce(src, 1) <> 1)
     SELECT g::date, sc."ChildID", c."FamilyID", sc."ProviderID", sc."ClassroomID",
-           coalesce(att."ProgramID", (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = sc."ScheduleID" ORDER BY sd."ScheduleDetailID" LIMIT 1)),
-           sc."ScheduleID", coalesce(att."TotalHours", 0), att."ChildID" IS NOT NULL, ab."AbsenceTypeID",
+           coalesce(att."ProgramID", (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = sd."ScheduleDetailID"
+                                      WHERE sd."ScheduleID" = sc."ScheduleID" AND dd."DayID" = extract(dow FROM g) + 1 ORDER BY sd."ScheduleDetailID" LIMIT 1)),
+           sc."ScheduleID", coalesce(att."TotalHours", 0), coalesce(att."TotalHours", 0) > 0 AND ab."ChildID" IS NULL, ab."AbsenceTypeID",
            coalesce(ab."Excused", false), coalesce(att."ManualEntry", false), att."CareTimeID"
     FROM "tblSchedule" sc
     JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     CROSS JOIN generate_series(greatest(s, sc."StartDate")::date, least(e, coalesce(sc."StopDate", e))::date, interval '1 day') g
-    LEFT JOIN att ON att."ChildID" = sc."ChildID" AND att."ProviderID" = sc."ProviderID" AND att.d = g::date
-    LEFT JOIN LATERAL (SELECT ca."AbsenceTypeID", t."Excused" FROM "tblChildAbsence" ca
+    LEFT JOIN LATERAL (SELECT * FROM att WHERE att."ChildID" = sc."ChildID" AND att."ProviderID" = sc."ProviderID" AND att.d = g::date
+                       ORDER BY att."TotalHours" DESC NULLS LAST LIMIT 1) att ON true
+    LEFT JOIN LATERAL (SELECT ca."ChildID", ca."AbsenceTypeID", t."Excused" FROM "tblChildAbsence" ca
                        LEFT JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = ca."AbsenceTypeID"
                        WHERE ca."ChildID" = sc."ChildID" AND g::date BETWEEN ca."AbsenceStartDate"::date AND coalesce(ca."AbsenceStopDate", ca."AbsenceStartDate")::date
-                       LIMIT 1) ab ON att."ChildID" IS NULL
-    WHERE extract(isodow FROM g) < 6
+                       LIMIT 1) ab ON true
+    WHERE EXISTS (SELECT 1 FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = sd."ScheduleDetailID"
+                  WHERE sd."ScheduleID" = sc."ScheduleID" AND dd."DayID" = extract(dow FROM g) + 1)
       AND (coalesce(div, 0) = 0 OR f."DivisionID" = div)
       AND (coalesce(prov, 0) = 0 OR sc."ProviderID" = prov)
       AND (coalesce(cls, 0) = 0 OR sc."ClassroomID" = cls)
@@ -69,7 +74,7 @@ $$;
 -- The same days with the program criteria applied and the day's CDE category: full time plus 10.5 hours or more,
 -- full time 6.5 to 10.5, three-quarter time 4 to 6.5, half time under 4 (attended days only).
 CREATE OR REPLACE FUNCTION "rptaAttendanceDaysCDE"(s timestamp, e timestamp, div double precision, spec double precision,
-    prov double precision, cls double precision, pg double precision, prog double precision, src integer DEFAULT 1)
+    prov double precision, cls double precision, pg double precision, prog double precision, src integer DEFAULT 0)
 RETURNS TABLE (d date, "ChildID" integer, "FamilyID" integer, "ProviderID" integer, "ClassroomID" integer,
                "ProgramID" integer, "ScheduleID" integer, "Hours" numeric, "Attended" boolean, "AbsenceTypeID" smallint,
                "Excused" boolean, "ManualEntry" boolean, "CareTimeID" integer, "FTP" integer, "FT" integer, "TQT" integer, "HT" integer)
@@ -615,18 +620,25 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The attendance calendar that payment entry shows: each day of the period with the child's times or absence, and
--- the week's, evening/weekend and month's hours.
+-- the week's, evening/weekend and month's hours (working and submitted attendance, as the attendance history reads it).
 CREATE OR REPLACE FUNCTION "srptAttendanceHistory_PPEntry"("criChildID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criUserID" integer DEFAULT NULL)
 RETURNS TABLE ("ChildID" integer, "ChildName" text, "ProviderID" integer, "ProviderName" text, "MonthYear" text, "WeekNum" integer,
                "CalendarDate" timestamp, "AttendanceDay" text, "TimeStr" text, "AbsenceType" text, "RegTotals" numeric,
                "EveningWeekendTotals" numeric, "Totals" numeric, "EveningWeekendPercent" numeric, "A" integer, "CalcGrandTotal" numeric)
 LANGUAGE sql STABLE AS $$
-    WITH d AS (
-        SELECT g::date d, (SELECT sum(a."TotalHours") FROM "tblAttendance" a WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date) hrs,
-               (SELECT string_agg(to_char(x."TimeIn", 'HH12:MI AM') || '-' || to_char(x."TimeOut", 'HH12:MI AM'), ' ' ORDER BY x."TimeIn")
-                FROM "tblAttendance" a JOIN "tblAttendanceDetail" x ON x."AttendanceID" = a."AttendanceID"
-                WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID" AND a."AttendanceDate"::date = g::date) times,
+    WITH a AS (
+        SELECT a."AttendanceDate"::date d, a."TotalHours", x."TimeIn", x."TimeOut", row_number() OVER (PARTITION BY a."AttendanceID" ORDER BY x."TimeIn") n
+        FROM "tblAttendance" a LEFT JOIN "tblAttendanceDetail" x ON x."AttendanceID" = a."AttendanceID"
+        WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID"
+        UNION ALL
+        SELECT a."AttendanceDate"::date, a."TotalHours", x."TimeIn", x."TimeOut", row_number() OVER (PARTITION BY a."AttendanceHistoryID" ORDER BY x."TimeIn")
+        FROM "tblAttendanceHistory" a LEFT JOIN "tblAttendanceHistoryDetail" x ON x."AttendanceHistoryID" = a."AttendanceHistoryID"
+        WHERE a."ChildID" = "criChildID" AND a."ProviderID" = "criProviderID"),
+    d AS (
+        SELECT g::date d, (SELECT sum(a."TotalHours") FROM a WHERE a.d = g::date AND a.n = 1) hrs,
+               (SELECT string_agg(to_char(a."TimeIn", 'HH12:MI AM') || '-' || to_char(a."TimeOut", 'HH12:MI AM'), ' ' ORDER BY a."TimeIn")
+                FROM a WHERE a.d = g::date) times,
                (SELECT t."AbsenceType" FROM "tblChildAbsence" ca JOIN "tlkpAbsenceType" t USING ("AbsenceTypeID")
                 WHERE ca."ChildID" = "criChildID" AND g::date BETWEEN ca."AbsenceStartDate"::date AND ca."AbsenceStopDate"::date LIMIT 1) absence
         FROM generate_series("criStartDate", "criStopDate", interval '1 day') g)

@@ -1431,7 +1431,7 @@ CREATE OR REPLACE FUNCTION "rptcFiscalStart"(d timestamp) RETURNS timestamp LANG
                           DATE '2000-07-01') o) x
 $$;
 
--- The scheduled weekdays (reports_a's rptaAttendanceDays) from the fiscal year's start to e of the children selected
+-- The scheduled days (reports_a's rptaAttendanceDays, working and submitted attendance) from the fiscal year's start to e of the children selected
 -- (AgencyOwnedCenter 1: agency-owned centers only), each with its family's certification, its classroom's mental
 -- health flag, its schedule's age group and the child's special need then (code, name, adjustment factor) and the
 -- CDE time category of the day (attended: its hours; else the schedule's).
@@ -1443,7 +1443,7 @@ LANGUAGE sql STABLE AS $$
            coalesce(f."Certified", false), coalesce(f."OnAid", false), coalesce(cl."MentalHealthCare", false), ag."AgeGroupCode", ag."AgeGroup",
            sn."SpecialNeedCode", sn."SpecialNeed", sn."AdjustmentFactor",
            CASE WHEN h >= 10.5 THEN 'FTP' WHEN h >= 6.5 THEN 'FT' WHEN h >= 4 THEN 'TQT' ELSE 'HT' END
-    FROM "rptaAttendanceDays"("rptcFiscalStart"(s), e, div, 0, prov, cls, pg, prog, 1) x
+    FROM "rptaAttendanceDays"("rptcFiscalStart"(s), e, div, 0, prov, cls, pg, prog, 0) x
     JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
     JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID"
     JOIN "tblSchedule" sc ON sc."ScheduleID" = x."ScheduleID"
