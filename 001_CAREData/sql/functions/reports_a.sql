@@ -38,7 +38,7 @@ RETURNS TABLE (d date, "ChildID" integer, "FamilyID" integer, "ProviderID" integ
                "ProgramID" integer, "ScheduleID" integer, "Hours" numeric, "Attended" boolean, "AbsenceTypeID" smallint,
                "Excused" boolean, "ManualEntry" boolean, "CareTimeID" integer)
 LANGUAGE sql STABLE AS $$
-    WITH att AS (
+    WITH att AS (SELECT DISTINCT ON ("ChildID", "ProviderID", d) * FROM (
         SELECT a."ChildID", a."ProviderID", a."AttendanceDate"::date d, a."TotalHours", a."CareTimeID",
                (SELECT x."ProgramID" FROM "tblAttendanceDetail" x WHERE x."AttendanceID" = a."AttendanceID" ORDER BY x."TimeIn" LIMIT 1) "ProgramID",
                EXISTS (SELECT 1 FROM "tblAttendanceDetail" x WHERE x."AttendanceID" = a."AttendanceID" AND x."ManualEntry") "ManualEntry"
@@ -47,7 +47,7 @@ LANGUAGE sql STABLE AS $$
         SELECT a."ChildID", a."ProviderID", a."AttendanceDate"::date, a."TotalHours", a."CareTimeID",
                (SELECT x."ProgramID" FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID" ORDER BY x."TimeIn" LIMIT 1),
                EXISTS (SELECT 1 FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID" AND x."ManualEntry")
-        FROM "tblAttendanceHistory" a WHERE coalesce(src, 1) <> 1)
+        FROM "tblAttendanceHistory" a WHERE coalesce(src, 1) <> 1) a ORDER BY "ChildID", "ProviderID", d, "TotalHours" DESC NULLS LAST)
     SELECT g::date, sc."ChildID", c."FamilyID", sc."ProviderID", sc."ClassroomID",
            coalesce(att."ProgramID", (SELECT sd."ProgramID" FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = sd."ScheduleDetailID"
                                       WHERE sd."ScheduleID" = sc."ScheduleID" AND dd."DayID" = extract(dow FROM g) + 1 ORDER BY sd."ScheduleDetailID" LIMIT 1)),
@@ -57,8 +57,7 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblChild" c ON c."ChildID" = sc."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     CROSS JOIN generate_series(greatest(s, sc."StartDate")::date, least(e, coalesce(sc."StopDate", e))::date, interval '1 day') g
-    LEFT JOIN LATERAL (SELECT * FROM att WHERE att."ChildID" = sc."ChildID" AND att."ProviderID" = sc."ProviderID" AND att.d = g::date
-                       ORDER BY att."TotalHours" DESC NULLS LAST LIMIT 1) att ON true
+    LEFT JOIN att ON att."ChildID" = sc."ChildID" AND att."ProviderID" = sc."ProviderID" AND att.d = g::date
     LEFT JOIN LATERAL (SELECT ca."ChildID", ca."AbsenceTypeID", t."Excused" FROM "tblChildAbsence" ca
                        LEFT JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = ca."AbsenceTypeID"
                        WHERE ca."ChildID" = sc."ChildID" AND g::date BETWEEN ca."AbsenceStartDate"::date AND coalesce(ca."AbsenceStopDate", ca."AbsenceStartDate")::date
