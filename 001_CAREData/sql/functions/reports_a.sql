@@ -497,7 +497,7 @@ LANGUAGE sql STABLE AS $$
     GROUP BY l."ProgramID" ORDER BY 2
 $$;
 
--- Attendance against enrollment: each scheduled weekday of the children selected with scheduled and actual hours,
+-- Attendance against enrollment: each scheduled day of the children selected with scheduled and actual hours,
 -- the variance, the day's absence and CDE category, and the special need adjustment factors.
 CREATE OR REPLACE FUNCTION "srptAttendanceEnrollment"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" integer DEFAULT 0, "criFamilyID" integer DEFAULT 0, "criChildID" integer DEFAULT 0,

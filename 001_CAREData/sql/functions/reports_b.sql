@@ -182,7 +182,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x.srt, x."AbsenceType"
 $$;
 
--- J134: the absent scheduled weekdays that belong to a run of at least criConsecutiveEnrolledDaysAbsentCount consecutive
+-- J134: the absent scheduled days that belong to a run of at least criConsecutiveEnrolledDaysAbsentCount consecutive
 -- scheduled days without attendance, one row per day, with the day's absence type when one is recorded.
 CREATE OR REPLACE FUNCTION "srptConsecutiveAbsence"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,

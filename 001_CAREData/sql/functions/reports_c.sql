@@ -775,7 +775,7 @@ $$;
 
 -- FENVARIO 9516D by program: for the prior period (the fiscal year's start, July 1st, to the day before StartDate)
 -- and the current one (StartDate to StopDate), the days the programs' providers operated (a day any child attended),
--- the children's days of attendance, days of enrollment (scheduled weekdays) and adjusted days of enrollment (those
+-- the children's days of attendance, days of enrollment (scheduled days) and adjusted days of enrollment (those
 -- attended or excused). Option true reads the current attendance, false the archive; AgencyOwnedCenter 1 keeps
 -- agency-owned centers. The days come from reports_a's rptaAttendanceDays.
 CREATE OR REPLACE FUNCTION "srptFENVARIO9516D"("criOption" boolean DEFAULT true, "criDivisionID" integer DEFAULT 0,
