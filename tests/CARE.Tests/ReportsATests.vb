@@ -137,6 +137,24 @@ Public Class ReportsATests
                          "ShowTotalPaymentsByProgram", "true"), "Fee January " & T, "Receipt " & T, "40.0000")
     End Sub
 
+    ''' <summary>Loads a second world of ReportsAData.sql (tag T &amp; "b"); its family's ID.</summary>
+    Private Function SecondFamily() As Integer
+        Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", T & "b"))
+        Return Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = 'Fam" & T & "b'")
+    End Function
+
+    <Fact>
+    Public Sub J100_AgingCountsTheFamiliesThatTheCriteriaSelect()
+        ' A second family with an invoice, under our specialist: one family for our family, two for the specialist.
+        Dim other = SecondFamily()
+        Sql("UPDATE ""tlnkFamilySpecialist"" SET ""SpecialistID"" = (SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "') WHERE ""FamilyID"" = " & other)
+        For Each run In {New With {.Field = "FamilyID", .Value = Fam, .Count = 1},
+                         New With {.Field = "SpecialistID", .Value = CInt(Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")), .Count = 2}}
+            Assert.Matches("\(" & run.Count & "\) Tj ET\s+BT [^(]*\(Total Family Count:\) Tj", Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0",
+                           run.Field, run.Value.ToString(), "EffectiveDate", "06/01/2026"))
+        Next
+    End Sub
+
     <Fact>
     Public Sub J103_J104_AttendanceEnrollmentAndExceptions()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString()}
@@ -215,6 +233,17 @@ Public Class ReportsATests
     Public Sub J117_Caseload()
         AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "GroupBy", "2", "ShowChildren", "true"),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "Program " & T)
+    End Sub
+
+    <Fact>
+    Public Sub J117_CaseloadCountsTheFamiliesOfEachGroupAndOfTheReport()
+        ' A second family's child at our provider, in a program of its own: two families in the provider's group, one in each program's.
+        Dim other = SecondFamily()
+        Sql("UPDATE ""tblSchedule"" SET ""ProviderID"" = " & Prov & " WHERE ""ChildID"" IN (SELECT ""ChildID"" FROM ""tblChild"" WHERE ""FamilyID"" = " & other & ")")
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "ShowChildren", "true", "GroupBy"}
+        AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", criteria.Concat({"2"}).ToArray()), "Provider " & T & " TOTAL FAMILIES: 2", "REPORT TOTAL FAMILIES: 2")
+        AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", criteria.Concat({"3"}).ToArray()), "Program " & T & " TOTAL FAMILIES: 1",
+                  "Program " & T & "b TOTAL FAMILIES: 1", "Program " & T & "b TOTAL CHILDREN: 1", "REPORT TOTAL FAMILIES: 2", "REPORT TOTAL CHILDREN: 2")
     End Sub
 
     <Fact>

@@ -1,6 +1,6 @@
 -- Rows for the report tests of ReportsBTests.vb, added to the world of ReportsAData.sql under the same tag __T__: a
 -- certificate status on the schedule, a family note, an enhanced referral, an evening schedule line, an emergency
--- contact, a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, a saved
+-- contact, the schedule's week days (Monday to Friday, where it has none), a family compliance task, a fee adjustment result and a second overlapping fee charge, a check, a saved
 -- certificate of the schedule (a fixed fee, a document it asks for, the family's fee type), the child's CD-9608 transfer, and the
 -- agency's options that the CDD-801A and certificate reports read, where it has none (standard certificate layout,
 -- no barcode, no RMR or co-payment memo).
@@ -24,6 +24,9 @@ BEGIN
     INSERT INTO "tlkpCertificateStatus" ("CertificateStatusID", "CertificateStatus", "CertificateStatusCode") VALUES (cst, 'Mailed __T__', 'M');
     UPDATE "tblSchedule" SET "CertificateStatusID" = cst WHERE "ScheduleID" = sch;
     UPDATE "tblScheduleDetail" SET "Evening" = true, "PartTimeRate" = 31.5 WHERE "ScheduleID" = sch;
+    INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
+    SELECT d."ScheduleDetailID", g FROM "tblScheduleDetail" d, generate_series(2, 6) g
+    WHERE d."ScheduleID" = sch AND NOT EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" x WHERE x."ScheduleDetailID" = d."ScheduleDetailID");
     UPDATE "tblChild" SET "PhysicianName" = 'Dr __T__', "PhysicianPhoneNumber" = '555-0100' WHERE "ChildID" = kid;
     UPDATE "tblFamily" SET "PrimaryHomePhone" = '555-0111', "PrimaryWorkPhone" = '555-0122', "CaseNumber" = 'C__T__' WHERE "FamilyID" = fam;
     INSERT INTO "tlkpFamilyNoteType" ("FamilyNoteTypeID", "FamilyNoteType", "FamilyNoteTypeCode", "Message") VALUES (nt, 'Call __T__', 'C', false);

@@ -190,6 +190,56 @@ Public Class ReportsBTests
         End Try
     End Sub
 
+    ''' <summary>The boxes Sunday to Friday in a row: ticked Monday, Wednesday and Friday.</summary>
+    Private Const MondayWednesdayFriday = "\(\[ \] \) Tj ET\s+BT [^(]*\(\[X\] \) Tj ET\s+BT [^(]*\(\[ \] \) Tj ET\s+BT [^(]*\(\[X\] \) Tj ET\s+BT [^(]*\(\[ \] \) Tj ET\s+BT [^(]*\(\[X\] \) Tj"
+
+    ''' <summary>Makes the world's schedule Monday, Wednesday and Friday (DayID 1 is Sunday).</summary>
+    Private Sub ScheduleMondayWednesdayFriday()
+        Sql("DELETE FROM ""tlnkScheduleDetailDay"" dd USING ""tblScheduleDetail"" d, ""tblSchedule"" s WHERE dd.""ScheduleDetailID"" = d.""ScheduleDetailID"" " &
+            "AND d.""ScheduleID"" = s.""ScheduleID"" AND s.""ChildID"" = " & Kid & "; INSERT INTO ""tlnkScheduleDetailDay"" (""ScheduleDetailID"", ""DayID"") " &
+            "SELECT d.""ScheduleDetailID"", g FROM ""tblScheduleDetail"" d JOIN ""tblSchedule"" s USING (""ScheduleID""), unnest('{2,4,6}'::int[]) g WHERE s.""ChildID"" = " & Kid)
+    End Sub
+
+    <Fact>
+    Public Sub J125_CertificatesTickTheDaysOfTheSchedule()
+        Own()
+        ScheduleMondayWednesdayFriday()
+        Assert.Matches(MondayWednesdayFriday, Report("/Reports/CertificateReport/PrintFamilyCertificate",
+            "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=1"))
+        ' The saved certificate's schedule lists those days alone.
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Dim file = Report("/Reports/CertificateReport/PrintCertificate", "CertificateID=" & certificate & "&CertificateType=0&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1")
+        AssertPdf(file, "Monday|Wednesday|Friday")
+        Assert.DoesNotContain("(Tuesday)", file)
+    End Sub
+
+    <Fact>
+    Public Sub J125_CertificatePrintsTheFamilysFeeInForce()
+        Own()
+        ' The family's own fee schedule for its size (13) and income: 17.25 / 9.75 with its income of January, 21.50 / 11.00 with that of June.
+        Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
+            "f AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT * FROM d) WHERE ""FamilyID"" = {Fam}) " &
+            "INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""FamilyFeeDescriptionID"") " &
+            "SELECT '2020-01-01', 13, i, ft, pt, 0, d.* FROM d, (VALUES (0, 17.25, 9.75), (3000, 21.5, 11)) v(i, ft, pt); " &
+            "UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, ""FamilyFeeEffectiveDate"" = '2026-01-01' WHERE ""FamilyID"" = {Fam}; " &
+            "INSERT INTO ""tblFamilyIncomeFeeHistory"" (""FamilyID"", ""IncomeAssessment"", ""EffectiveDate"", ""FamilyFeeEffectiveDate"", ""Size"", ""IncomeTotal"", " &
+            """FamilyFeeType"", ""WaiveFee"", ""WaiveFoodProgramEligibility"", ""InitialStateMedian"") VALUES ({Fam}, 1, '2026-06-01', '2026-06-01', 13, 3500, 0, false, false, false)"))
+        Dim fees = "\({0}\) Tj ET\s+BT [^(]*\({1}\) Tj ET\s+BT [^(]*\(Family Fees:\) Tj"
+        For Each run In {"3/1/2026 17.25 9.75", "7/1/2026 21.50 11.00"}
+            Dim r = run.Split(" "c)
+            Assert.Matches(String.Format(fees, r(1).Replace(".", "\."), r(2).Replace(".", "\.")), Report("/Reports/CertificateReport/PrintFamilyCertificate",
+                "EffectiveDate=" & r(0) & "&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=1"))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub J143_EveningSchedulesTickTheDaysOfTheSchedule()
+        Own()
+        ScheduleMondayWednesdayFriday()
+        Dim file = Report("/Reports/EveningWeekendSchedulesReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1")
+        Assert.Matches("\(Kid" & T & ", Kim\)[\s\S]*?" & MondayWednesdayFriday & " ET\s+BT [^(]*\(\[ \] \) Tj", file)
+    End Sub
+
     <Fact>
     Public Sub J148_J149_FeeScreensPrintTheirReports()
         Dim criteria = "DivisionID=1&FamilyID={Fam}&ChildID=&ProgramID=&SpecialistID=&ProviderID=&StartDate=01/01/2026&StopDate=03/31/2026"

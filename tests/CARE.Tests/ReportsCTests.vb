@@ -132,6 +132,19 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
+    Public Sub J158_TaxCertificateCountsThePaymentsPosted()
+        ' The family in a division of its own, its receipts (61 on 10 March, 62 on 10 April) posted from cash receipt entry.
+        Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam)
+        Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", div.ToString(), "UserID", "1")
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = " & Fam))
+        For Each run In {"12/31/2026 123.0000", "03/31/2026 61.0000"}
+            AssertPdf(Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport", "DivisionID", div.ToString(), "FamilyID", Fam.ToString(), "StartDate", "01/01/2026",
+                             "StopDate", run.Split(" "c)(0), "FamilyTermShow", "2"), "Pat Fam" & T, run.Split(" "c)(1))
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J179_HourlyChildCount()
         ' Scheduled 8:00 to 16:00: counted in the half hours from 8:00 through 15:30 of each weekday.
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
@@ -139,6 +152,13 @@ Public Class ReportsCTests
         AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
         Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" + ""_1600"" + ""_730"" " &
                                  "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+
+    <Fact>
+    Public Sub J179_HourlyChildCountOfAClassroomWithoutAMaximumEnrollment()
+        Sql("UPDATE ""tblClassroom"" SET ""MaximumEnrollment"" = NULL WHERE ""ProviderID"" = " & Prov)
+        AssertPdf(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                         "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"), "Room " & T, "Kid" & T & ", Kim")
     End Sub
     <Fact>
     Public Sub J162_PaymentPlanQueue()

@@ -417,7 +417,7 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN "criStopDate"::date - inv.idate::date BETWEEN 31 AND 60 THEN inv.owed ELSE 0 END,
            CASE WHEN "criStopDate"::date - inv.idate::date BETWEEN 61 AND 90 THEN inv.owed ELSE 0 END,
            CASE WHEN "criStopDate"::date - inv.idate::date > 90 THEN inv.owed ELSE 0 END,
-           inv.void, (SELECT count(DISTINCT i."FamilyID") FROM inv i)
+           inv.void, dense_rank() OVER (ORDER BY f."FamilyID") + dense_rank() OVER (ORDER BY f."FamilyID" DESC) - 1 -- the families of the rows
     FROM inv JOIN "tblFamily" f ON f."FamilyID" = inv."FamilyID"
     LEFT JOIN "tblProgram" pg ON pg."ProgramID" = inv.prog LEFT JOIN "tblProvider" p ON p."ProviderID" = inv.prov
     LEFT JOIN LATERAL (SELECT sp.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp USING ("SpecialistID")
@@ -854,7 +854,11 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Caseload: the children with a schedule that the criteria select, grouped by GroupBy (ReportFormat 1 specialist,
--- 2 provider, 3 program, else zip code group), with the family's certification and the child's age and program.
+-- 2 provider, 3 program, else zip code group), with the family's certification and the child's age and program, and
+-- the families and children counted in the report and in the group.
+DROP FUNCTION IF EXISTS "srptCaseload"(integer, integer, integer, integer, integer, integer, numeric, numeric, timestamp, timestamp, timestamp,
+    timestamp, timestamp, timestamp, timestamp, timestamp, boolean, timestamp, timestamp, timestamp, timestamp, timestamp, timestamp, integer, integer,
+    integer, integer);
 CREATE OR REPLACE FUNCTION "srptCaseload"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
     "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0,
     "criProgramID" integer DEFAULT 0, "criChildAgeFrom" numeric DEFAULT 0, "criChildAgeTo" numeric DEFAULT 0,
@@ -872,7 +876,7 @@ RETURNS TABLE ("GroupID" integer, "GroupLabel" text, "GroupName" text, "FamilyID
                "BirthDate" timestamp, "ChildAge" numeric, "ScheduleID" integer, "ProviderName" text, "ScheduleStartDate" timestamp,
                "ScheduleStopDate" timestamp, "ProgramName" text, "ProgramFrom" timestamp, "ProgramTo" timestamp, "ProgramToDay" integer,
                "ProgramFromYear" integer, "ProgramFromMonth" integer, "ProgramFromDay" integer, "ProgramToYear" integer, "ProgramToMonth" integer,
-               "FamilyCount" bigint, "ChildCount" bigint, "ChildGroupCount" bigint, "RecordCountTotal" bigint,
+               "FamilyCount" bigint, "ChildCount" bigint, "ChildGroupCount" bigint, "RecordCountTotal" bigint, "FamilyGroupCount" bigint,
                "Cri_DivisionName" text, "Cri_SpecialistName" text, "Cri_ProviderName" text, "Cri_ClassroomName" text, "Cri_ProgramName" text,
                "Cri_ProgramGroupName" text, "Cri_ReportFormatName" text, "Cri_ChildAgeFrom" numeric, "Cri_ChildAgeTo" numeric,
                "Cri_ScheduleStartDateFrom" timestamp, "Cri_ScheduleStartDateTo" timestamp, "Cri_ScheduleStopDateFrom" timestamp,
@@ -915,8 +919,9 @@ LANGUAGE sql STABLE AS $$
            g."CertStopDate", g."ChildID", g."LastName" || ', ' || g."FirstName", g."BirthDate", g.age, g."ScheduleID", g."ProviderName", g."StartDate",
            g."StopDate", g."ProgramName", g.pfrom, g.pto, extract(day FROM g.pto)::int, extract(year FROM g.pfrom)::int, extract(month FROM g.pfrom)::int,
            extract(day FROM g.pfrom)::int, extract(year FROM g.pto)::int, extract(month FROM g.pto)::int,
-           (SELECT count(DISTINCT x.fid) FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid), (SELECT count(DISTINCT x."ChildID") FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid),
-           count(*) OVER (PARTITION BY g.gid, g.fid), count(*) OVER (),
+           (SELECT count(DISTINCT x.fid) FROM g x), (SELECT count(DISTINCT x."ChildID") FROM g x),
+           (SELECT count(DISTINCT x."ChildID") FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid), count(*) OVER (),
+           (SELECT count(DISTINCT x.fid) FROM g x WHERE x.gid IS NOT DISTINCT FROM g.gid),
            (SELECT d."Division" FROM "tlkpDivision" d WHERE d."DivisionID" = "criDivisionID"),
            (SELECT t."LastName" || ', ' || t."FirstName" FROM "tlkpSpecialist" t WHERE t."SpecialistID" = "criSpecialistID"),
            (SELECT p."ProviderName" FROM "tblProvider" p WHERE p."ProviderID" = "criProviderID"),

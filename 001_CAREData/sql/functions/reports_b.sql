@@ -210,7 +210,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", c."LastName", c."FirstName", r.d
 $$;
 
--- J143: the evening/weekend schedule lines active on the effective date (all schedule lines with IncludeAllSchedules).
+-- J143: the evening/weekend schedule lines active on the effective date (all schedule lines with IncludeAllSchedules),
+-- each with the week days of its schedule (tlnkScheduleDetailDay, 1 Sunday ... 7 Saturday).
 -- SortID 1 groups by provider, 2 by specialist, 3 by family.
 CREATE OR REPLACE FUNCTION "srptEveningWeekendSchedules"("criDivisionID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
     "criSpecialistID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criSortID" double precision DEFAULT 1,
@@ -226,7 +227,7 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN d."Evening" OR d."Weekend" THEN 100 ELSE 0 END::numeric,
            concat_ws(' / ', CASE WHEN d."Evening" THEN 'Evening' END, CASE WHEN d."Weekend" THEN 'Weekend' END),
            1::numeric, d."FullTimeRate", d."PartTimeRate",
-           d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", d."Weekend",
+           1 = ANY (dy.days), 2 = ANY (dy.days), 3 = ANY (dy.days), 4 = ANY (dy.days), 5 = ANY (dy.days), 6 = ANY (dy.days), 7 = ANY (dy.days),
            CASE coalesce("criSortID", 1) WHEN 2 THEN sp."SpecialistID" WHEN 3 THEN f."FamilyID" ELSE p."ProviderID" END,
            CASE coalesce("criSortID", 1) WHEN 2 THEN 'Specialist:' WHEN 3 THEN 'Family:' ELSE 'Provider:' END,
            CASE coalesce("criSortID", 1) WHEN 2 THEN sp."FirstName" || ' ' || sp."LastName" WHEN 3 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" ELSE p."ProviderName" END,
@@ -242,6 +243,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = d."RateTypeID"
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
+    LEFT JOIN LATERAL (SELECT coalesce(array_agg(dd."DayID"::int), '{}') days FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID") dy ON true
     WHERE (d."Evening" OR d."Weekend" OR coalesce("criIncludeAllSchedules", false))
       AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
       AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
@@ -1517,8 +1519,8 @@ END $$;
 -- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
 -- (division, family, provider, child: 0 or none for all; a certificate's own schedules, tcertSchedule, with criCertificateID),
 -- with the child, the family (its print address), the provider as payee, the specialist, the agency heading and the
--- certificate's signature. Weekend lines are Saturday and Sunday, the others Monday to Friday; a variable line prints
--- its weekly hours as VarHours.
+-- certificate's signature and the family's fee in force (FamilyFees_FeeList). Each line ticks the week days of its
+-- schedule (tlnkScheduleDetailDay, 1 Sunday ... 7 Saturday); a variable line prints its weekly hours as VarHours.
 CREATE OR REPLACE FUNCTION "rptbCertificateLines"(eff timestamp, div double precision, fam double precision, prov double precision,
     kid double precision, cert double precision)
 RETURNS SETOF "rptbCertificateLine"
@@ -1526,11 +1528,11 @@ LANGUAGE sql STABLE AS $$
     SELECT d."ScheduleDetailID", s."ScheduleID", 'Regular Schedule', d."RateBookDetailID" IS NOT NULL, d."Variable", rt."RateType", d."StartTime", d."StopTime",
            d."Hours", d."WeeklyHours", coalesce(s."WeeklyHoursRegular", d."WeeklyHours"), CASE WHEN d."Variable" THEN coalesce(d."WeeklyHours", 0)::text ELSE '' END,
            d."FullTimeRate", d."PartTimeRate", d."FullTimeCoPay", d."PartTimeCoPay", p."ProgramCode", p."ProgramName",
-           d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", NOT d."Weekend", d."Weekend", d."Evening", d."Weekend",
+           1 = ANY (dy.days), 2 = ANY (dy.days), 3 = ANY (dy.days), 4 = ANY (dy.days), 5 = ANY (dy.days), 6 = ANY (dy.days), 7 = ANY (dy.days), d."Evening", d."Weekend",
            EXISTS (SELECT 1 FROM "tlnkChildSpecialNeed" n WHERE n."ChildID" = c."ChildID"), false, false,
            d."Breakfast", d."Lunch", d."Snack", d."Dinner", s."StartDate", s."StopDate", s."Memo", s."PayFamily", s."SiblingDiscount", false,
            coalesce(d."FullTimeCoPay", 0) <> 0 OR coalesce(d."PartTimeCoPay", 0) <> 0, s."PayEnrolled", s."PayActual",
-           NULL::numeric, NULL::timestamp, NULL::numeric, NULL::numeric, h."FamilyFeeType",
+           NULL::numeric, NULL::timestamp, fee."FullTimeFee"::numeric, fee."PartTimeFee"::numeric, h."FamilyFeeType",
            c."ChildID", c."FirstName", c."LastName", c."BirthDate", f."FamilyID", f."FamilyID",
            f."PrimaryFirstName", f."PrimaryLastName", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryLastName",
            concat_ws(' ', coalesce(f."MailAddress1", f."Address1"), coalesce(f."MailAddress2", f."Address2")), coalesce(f."MailAddress1", f."Address1"),
@@ -1551,6 +1553,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblProgram" p ON p."ProgramID" = d."ProgramID"
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
     LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", eff) h ON true
+    LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."IncomeFeeID" = h."IncomeFeeID") fee ON true
+    LEFT JOIN LATERAL (SELECT coalesce(array_agg(dd."DayID"::int), '{}') days FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID") dy ON true
     CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
     WHERE (coalesce(cert, 0) = 0 OR s."ScheduleID" IN (SELECT x."ScheduleID" FROM "tcertSchedule" x WHERE x."CertificateID" = cert))
       AND (coalesce(cert, 0) <> 0 OR eff IS NULL OR (s."StartDate" <= eff AND coalesce(s."StopDate", eff) >= eff))
@@ -1585,7 +1589,8 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = x."ScheduleDetailID"
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = d."PaymentTypeID"
     CROSS JOIN generate_series(1, 7) g
-    WHERE ("criPaymentTypeCode" IS NULL OR pt."PaymentTypeCode" = "criPaymentTypeCode") AND (g IN (1, 7)) = x."Weekend"
+    WHERE ("criPaymentTypeCode" IS NULL OR pt."PaymentTypeCode" = "criPaymentTypeCode")
+      AND EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = x."ScheduleDetailID" AND dd."DayID" = g)
     ORDER BY x."ScheduleID", g
 $$;
 

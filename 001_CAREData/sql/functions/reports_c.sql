@@ -284,9 +284,9 @@ $$;
 
 -- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
 -- each child scheduled then in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each half
--- hour from 6:30 to 22:00 that its schedule covers, the classroom's count of children that day, its primary teacher,
--- and (HasService) whether any child of the classroom is there in that half hour; SortBy 1 orders the children by
--- start time. db.sh drops the functions first.
+-- hour from 6:30 to 22:00 that its schedule covers, the classroom's count of children that day, its maximum enrollment
+-- (0 where none was saved), its primary teacher, and (HasService) whether any child of the classroom is there in that
+-- half hour; SortBy 1 orders the children by start time. db.sh drops the functions first.
 DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
 CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
     "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
@@ -296,7 +296,7 @@ CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer
 CREATE OR REPLACE FUNCTION "rptcHourlyChildCount"(div integer, prov integer, cls integer, center integer, ds timestamp, de timestamp, sortby integer)
 RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     WITH k AS (
-        SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", cl."MaximumEnrollment", g::timestamp d,
+        SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", coalesce(cl."MaximumEnrollment", 0) "MaximumEnrollment", g::timestamp d,
                c."LastName" || ', ' || c."FirstName" "Child", min(sd."StartTime"::time) t1, max(sd."StopTime"::time) t2
         FROM "tblSchedule" s
         JOIN "tblScheduleDetail" sd ON sd."ScheduleID" = s."ScheduleID"
@@ -365,7 +365,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblAgency" a5 ON a5."AgencyID" = 5 LEFT JOIN "tblAgency" a6 ON a6."AgencyID" = 6
 $$;
 
--- Each family's fees paid in the range (applied cash receipts) for its tax certificate, with the agency's name and
+-- Each family's fees paid in the range (its receipts, entered or posted) for its tax certificate, with the agency's name and
 -- address. FamilyTermShow 1 keeps families terminated in [TermFrom, TermTo], 2 those not terminated, 0 all.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeTaxCertificateReport"("criFamilyID" integer DEFAULT 0, "criDivisionID" integer DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criFamilyTermShow" integer DEFAULT 0,
@@ -378,11 +378,12 @@ RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "SecondaryFamilyName" text
                "FooterAgency5_Location" text, "FooterAgency5_Telephone" text, "FooterAgency5_Address" text,
                "FooterAgency6_Location" text, "FooterAgency6_Telephone" text, "FooterAgency6_Address" text)
 LANGUAGE sql STABLE AS $$
+    WITH paid AS (SELECT r."FamilyID", r."AppliedAmount" amount
+                  FROM "srptFamilyFeePaymentReceipt"("criFamilyID", 0, "criDivisionID", "criStartDate"::date, "criStopDate"::date, NULL, 0) r)
     SELECT f."FamilyID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName",
            nullif(trim(coalesce(f."SecondaryFirstName", '') || ' ' || coalesce(f."SecondaryLastName", '')), ''),
            trim(f."Address1" || ' ' || coalesce(f."Address2", '')), f."City", f."State", f."ZipCode", f."PrimarySSN", f."SecondarySSN",
-           extract(year FROM "criStartDate")::int, (SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
-               AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date) t,
+           extract(year FROM "criStartDate")::int, (SELECT sum(r.amount) FROM paid r WHERE r."FamilyID" = f."FamilyID") t,
            a."AgencyName", a."FederalIDNumber", NULL::bytea,
            af.*
     FROM "tblFamily" f
@@ -392,8 +393,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criFamilyTermShow", 0) <> 1 OR (f."TermDate" IS NOT NULL AND f."TermDate"::date BETWEEN coalesce("criFamilyTermFrom", '-infinity')::date
                                                      AND coalesce("criFamilyTermTo", 'infinity')::date))
       AND (coalesce("criFamilyTermShow", 0) <> 2 OR f."TermDate" IS NULL)
-      AND EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE r."FamilyID" = f."FamilyID"
-                  AND r."TransactionDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date)
+      AND EXISTS (SELECT 1 FROM paid r WHERE r."FamilyID" = f."FamilyID")
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName"
 $$;
 
