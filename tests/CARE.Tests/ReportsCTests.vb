@@ -155,6 +155,17 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
+    Public Sub J179_HourlyChildCountTakesTheDaysOfTheSchedule()
+        ' Scheduled Monday, Wednesday and Friday: counted on Monday 2 March, not on Tuesday 3 March.
+        Sql("DELETE FROM ""tlnkScheduleDetailDay"" dd USING ""tblScheduleDetail"" d, ""tblSchedule"" s WHERE dd.""ScheduleDetailID"" = d.""ScheduleDetailID"" " &
+            "AND d.""ScheduleID"" = s.""ScheduleID"" AND s.""ChildID"" = " & Kid & " AND dd.""DayID"" IN (3, 5)")
+        Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                          "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
+        AssertPdf(file, "Monday", "Kid" & T & ", Kim")
+        Assert.DoesNotContain("(Tuesday)", file)
+    End Sub
+
+    <Fact>
     Public Sub J179_HourlyChildCountOfAClassroomWithoutAMaximumEnrollment()
         Sql("UPDATE ""tblClassroom"" SET ""MaximumEnrollment"" = NULL WHERE ""ProviderID"" = " & Prov)
         AssertPdf(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",

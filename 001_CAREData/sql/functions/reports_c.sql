@@ -283,10 +283,11 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
--- each child scheduled then in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each half
--- hour from 6:30 to 22:00 that its schedule covers, the classroom's count of children that day, its maximum enrollment
--- (0 where none was saved), its primary teacher, and (HasService) whether any child of the classroom is there in that
--- half hour; SortBy 1 orders the children by start time. db.sh drops the functions first.
+-- each child scheduled that day (its schedule's days, tlnkScheduleDetailDay) in a classroom (agency-owned centers with
+-- ChildCareCenter 1), with a 1 in each half hour from 6:30 to 22:00 that its schedule covers, the classroom's count of
+-- children that day, its maximum enrollment (0 where none was saved), its primary teacher, and (HasService) whether
+-- any child of the classroom is there in that half hour; SortBy 1 orders the children by start time. db.sh drops the
+-- functions first.
 DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
 CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
     "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
@@ -306,6 +307,7 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
         CROSS JOIN generate_series(greatest(ds, s."StartDate")::date, least(de, coalesce(s."StopDate", de))::date, interval '1 day') g
         WHERE extract(isodow FROM g) < 6 AND sd."StartTime" IS NOT NULL AND sd."StopTime" IS NOT NULL
+          AND EXISTS (SELECT 1 FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = sd."ScheduleDetailID" AND dd."DayID" = extract(dow FROM g) + 1)
           AND (coalesce(div, 0) = 0 OR f."DivisionID" = div) AND (coalesce(prov, 0) = 0 OR s."ProviderID" = prov)
           AND (coalesce(cls, 0) = 0 OR s."ClassroomID" = cls) AND (center <> 1 OR pr."AgencyOwnedCenter")
         GROUP BY 1, 2, 3, 4, 5, 6, 7),
