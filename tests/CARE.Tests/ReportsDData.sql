@@ -73,6 +73,9 @@ BEGIN
     SELECT '2026-04-02', 'Q__T__', 1, l."FamilyID", l."ChildID", l."ProgramID", l."ScheduleID", NULL, prov, '2026-03-01', '2026-03-31',
            l."PaymentTypeID", l."RateTypeID", l."CareTimeID", 60, 5, 300, false, false, false, false, false, false, false
     FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
+    -- Mondays only (ReportsAData.sql schedules the child Monday to Friday).
+    DELETE FROM "tlnkScheduleDetailDay" dd USING "tblScheduleDetail" sd JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID"
+    WHERE dd."ScheduleDetailID" = sd."ScheduleDetailID" AND sc."ChildID" = kid;
     INSERT INTO "tlnkScheduleDetailDay" ("ScheduleDetailID", "DayID")
     SELECT sd."ScheduleDetailID", 2 FROM "tblScheduleDetail" sd JOIN "tblSchedule" sc ON sc."ScheduleID" = sd."ScheduleID" WHERE sc."ChildID" = kid;
     INSERT INTO "tlkpNeedStatus" ("NeedStatus", "NeedStatusCode", "Inactive") VALUES ('Working __T__', 'W', false) RETURNING "NeedStatusID" INTO id;
