@@ -125,6 +125,10 @@ Public Class ScheduleRepository
 
         SetFamilyDivisionID(record.ID)
         If ScheduleDeletionValidator.Validate(record) = True Then
+            ' Find loads the weekly rows, so the model deletes them with the schedule (the database takes their days).
+            For Each detail In record.ScheduleDetails.ToList()
+                Entities.DeleteObject(detail)
+            Next
             success = MyBase.Delete(record)
         Else
             Throw New ModelValidation.ModelValidationException(ScheduleDeletionValidator.Message)

@@ -41,6 +41,18 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>J003: a child is deleted with its race, absence and leave of absence.</summary>
+    <Fact>
+    Public Sub ChildIsDeletedWithItsRaceAbsenceAndLOA()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        AttendanceFeeData.Execute("WITH r AS (INSERT INTO ""tlkpRace"" (""Race"") VALUES ('Race') RETURNING ""RaceID"") INSERT INTO ""tlnkChildRace"" (""ChildID"", ""RaceID"") SELECT @p0, ""RaceID"" FROM r;
+            INSERT INTO ""tblChildAbsence"" (""ChildID"", ""AbsenceStartDate"", ""AbsenceStopDate"") VALUES (@p0, '2027-01-04', '2027-01-05');
+            INSERT INTO ""tlnkChildLOA"" (""ChildID"", ""StartDate"") VALUES (@p0, '2027-02-01')", childID)
+        Assert.Contains("The child was successfully deleted.", Site.Post("/CaseManagement/Child/Delete/" & childID))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblChild"" WHERE ""ChildID"" = @p0) + (SELECT count(*) FROM ""tlnkChildRace"" WHERE ""ChildID"" = @p0) + " &
+            "(SELECT count(*) FROM ""tblChildAbsence"" WHERE ""ChildID"" = @p0) + (SELECT count(*) FROM ""tlnkChildLOA"" WHERE ""ChildID"" = @p0)", childID)))
+    End Sub
+
     ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
     <Fact>
     Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
@@ -232,6 +244,10 @@ Public Class ChildProviderScreenTests
             Assert.Contains("""isValid"":true", Site.GetPage(hours))
             Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
             Assert.Contains("""isValid"":false", Site.GetPage(hours))
+            ' J071: the schedule is deleted with its saved row, its working copy and their days.
+            Assert.Contains("The schedule record was successfully deleted.", Site.Post("/CaseManagement/Schedule/Delete/" & scheduleID))
+            Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0) + " &
+                "(SELECT count(*) FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = @p0) + (SELECT count(*) FROM ""tmpScheduleDetail"" WHERE ""ScheduleID"" = @p0)", scheduleID)))
         Finally
             ' The age bracket and care time are the whole agency's (others may not overlap them): removed with their rate.
             Using db As New CAREEntities
@@ -480,6 +496,25 @@ Public Class ChildProviderScreenTests
         Site.Post("/CaseManagement/Provider/Delete/" & payee)
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = {payee}")))
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {providerID}")))
+    End Sub
+
+    ''' <summary>J057: a provider is deleted with its GAIN number, contact and log note; a provider with a schedule is refused.</summary>
+    <Fact>
+    Public Sub ProviderIsDeletedWithItsOwnRowsAndRefusedWithASchedule()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        AttendanceFeeData.Execute("INSERT INTO ""tblProviderGAIN"" (""ProviderID"", ""GAINNumber"") VALUES (@p0, '123');
+            WITH t AS (INSERT INTO ""tlkpCommunicationType"" (""CommType"") VALUES ('Phone') RETURNING ""CommTypeID"")
+            INSERT INTO ""tlnkproviderCommunication"" (""providerID"", ""CommTypeID"", ""ParentTypeID"", ""AddSMS"") SELECT @p0, ""CommTypeID"", 1, false FROM t;
+            INSERT INTO ""tlnkProviderLog"" (""ProviderLogID"", ""ProviderID"", ""LogDate"", ""LogNotes"", ""Viewed"")
+            SELECT coalesce(max(""ProviderLogID""), 0) + 1, @p0, '2027-01-01', 'called', false FROM ""tlnkProviderLog""", providerID)
+        Assert.Contains("The provider record was successfully deleted.", Site.Post("/CaseManagement/Provider/Delete/" & providerID))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = @p0) + (SELECT count(*) FROM ""tblProviderGAIN"" WHERE ""ProviderID"" = @p0) + " &
+            "(SELECT count(*) FROM ""tlnkproviderCommunication"" WHERE ""providerID"" = @p0) + (SELECT count(*) FROM ""tlnkProviderLog"" WHERE ""ProviderID"" = @p0)", providerID)))
+
+        Dim scheduleID = NewScheduleOfANewChild()
+        Dim busy = CInt(AttendanceFeeData.Scalar("SELECT ""ProviderID"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0", scheduleID))
+        Assert.Contains("One or more schedules are assigned to this provider. The provider cannot be deleted.", Site.Post("/CaseManagement/Provider/Delete/" & busy))
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = @p0", busy)))
     End Sub
 
     ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file

@@ -43,6 +43,27 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
 
+    ''' <summary>J023: a family is deleted with its contact, case note and child; a family with a fee in the ledger is refused.</summary>
+    <Fact>
+    Public Sub FamilyIsDeletedWithItsOwnRowsAndRefusedWithAFee()
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Del" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyContact/Create?parentId=" & id, "FamilyID", id.ToString(), "ParentTypeID", "1", "ContactTypeID", "1", "Detail", "(555) 123-4567")
+        Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", "a note")
+        ChildProviderData.NewChild(Site, id, "Kid" & TestData.UniqueText())
+        Dim own = "SELECT (SELECT count(*) FROM ""tlnkFamilyCommunication"" WHERE ""FamilyID"" = {0}) || ' ' || (SELECT count(*) FROM ""tlnkFamilyNotes"" WHERE ""FamilyID"" = {0}) || ' ' || " &
+                  "(SELECT count(*) FROM ""tblChild"" WHERE ""FamilyID"" = {0}) || ' ' || (SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = {0})"
+        Assert.Equal("1 1 1 1", Sql(String.Format(own, id)))
+        Assert.Contains("The family was successfully deleted.", Site.Post("/CaseManagement/Family/Delete/" & id))
+        Assert.Equal("0 0 0 0", Sql(String.Format(own, id)))
+
+        Dim billed = AddFamily("Fee" & TestData.UniqueText())
+        Sql("INSERT INTO ""tblARLedger"" (""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
+            "SELECT 0, 0, '2026-01-01', " & billed & ", 5, 0, min(""UserID""), false FROM ""tlkpUser""")
+        Assert.Contains("This Family has family fees in the system. The Family cannot be deleted.", Site.Post("/CaseManagement/Family/Delete/" & billed))
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = " & billed)))
+    End Sub
+
     ''' <summary>A parent's SSN may stand on one family only: a second family with it is refused, naming the first.</summary>
     <Fact>
     Public Sub DuplicateParentSSNIsRefused()
