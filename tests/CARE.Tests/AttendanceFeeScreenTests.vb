@@ -93,6 +93,18 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
+    Public Sub J077_ADayOfAttendanceIsDeletedWithItsDetails()
+        Dim d As New AttendanceFeeData
+        AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
+                                  d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Dim day = CInt(AttendanceFeeData.Scalar("SELECT min(""AttendanceHistoryID"") FROM ""tblAttendanceHistoryDetail"" WHERE ""AttendanceHistoryID"" IN " &
+                                                "(SELECT ""AttendanceHistoryID"" FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0)", d.ChildID))
+        Assert.Contains("""success"":true", Site.Post("/AttendanceTracking/AttendanceHistory/DeleteDaily?AttendanceID=" & day))
+        Assert.Equal(0, Count("SELECT (SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""AttendanceHistoryID"" = @p0) + " &
+                              "(SELECT count(*) FROM ""tblAttendanceHistoryDetail"" WHERE ""AttendanceHistoryID"" = @p0)", day))
+    End Sub
+
+    <Fact>
     Public Sub J078_AnAttendanceSheetIsCreatedWithItsFirstStatus()
         Dim d As New AttendanceFeeData
         Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")

@@ -205,6 +205,29 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
+    ''' <summary>J035: a notice with a child, a schedule, a required document and an ST1-09 referral is deleted with them, and so is its copy.</summary>
+    <Fact>
+    Public Sub NoticeIsDeletedWithItsChildrenSchedulesDocumentsAndReferral()
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", "n", "FamilyNOATypeID", "5")
+        Dim noaID = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+        Dim childID = ChildProviderData.NewChild(Site, id, "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Sql(String.Format("INSERT INTO ""tlnkFamilyNOAChildProvider"" (""FamilyNOAID"", ""ChildID"", ""ProviderID"") VALUES ({0}, {1}, {2});
+            INSERT INTO ""tlnkFamilyNOAChildSchedule"" (""FamilyNOAID"", ""ScheduleID"") VALUES ({0}, {3});
+            WITH d AS (INSERT INTO ""tlkpRequiredDocument"" (""RequiredDocument"", ""Inactive"") VALUES ('Pay stubs', false) RETURNING ""RequiredDocumentID"")
+            INSERT INTO ""tlnkFamilyNOARequiredDocument"" (""FamilyNOAID"", ""RequiredDocumentID"") SELECT {0}, ""RequiredDocumentID"" FROM d;
+            INSERT INTO ""tlnkFamilyNOA_TALREVAN_ST109"" (""FamilyNOAID"", ""Providername"", ""DueDate"") VALUES ({0}, 'P', '2026-04-01')", noaID, childID, providerID, scheduleID))
+        Dim copyID = CInt(Regex.Match(Site.GetPage("/CaseManagement/FamilyNOA/CopyNOA/" & noaID), """newNOAID"":(\d+)").Groups(1).Value)
+        For Each notice In {copyID, noaID}
+            Assert.Contains("The Family NOA was successfully deleted.", Site.Post("/CaseManagement/FamilyNOA/Delete/" & notice & "?familyID=" & id))
+        Next
+        Dim left = "(SELECT count(*) FROM ""{0}"" WHERE ""FamilyNOAID"" IN ({1}, {2}))"
+        Assert.Equal(0L, CLng(Sql("SELECT " & String.Join(" + ", {"tlnkFamilyNOA", "tlnkFamilyNOAChildProvider", "tlnkFamilyNOAChildSchedule", "tlnkFamilyNOARequiredDocument", "tlnkFamilyNOA_TALREVAN_ST109"}.
+                                                    Select(Function(t) String.Format(left, t, noaID, copyID))))))
+    End Sub
+
     ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
     ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
     <Fact>

@@ -165,8 +165,12 @@ Public Class SetupScreenTests
         Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Edit", "DistrictID", id, "DistrictName", name & "E")
         Assert.Contains("<td>" & name & "E</td>", Site.GetPage("/Setup/SchoolDistrict/Search?id=&Name=" & Uri.EscapeDataString(name)))
 
+        ' J322: the district goes with its own vacation.
+        AttendanceFeeData.Execute("INSERT INTO ""tlkpSchoolDistrictVacation"" (""SchoolDistrictID"", ""Description"") VALUES (@p0, 'Break')", CInt(id))
         Site.Post("/Setup/SchoolDistrict/DeleteSchoolDistrict", "DistrictID", id)
         Assert.DoesNotContain(name, Site.GetPage("/Setup/SchoolDistrict"))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpSchoolDistrict"" WHERE ""SchoolDistrictID"" = @p0) + " &
+            "(SELECT count(*) FROM ""tlkpSchoolDistrictVacation"" WHERE ""SchoolDistrictID"" = @p0)", CInt(id))))
     End Sub
 
     <Fact>
@@ -210,6 +214,10 @@ Public Class SetupScreenTests
         Assert.Contains("name=""SchoolTrackTemplateID"" type=""text"" value=""" & template & """", add)
         Site.Post(FormAction(add), Filled(add, tag, "Break " & tag))
         Assert.Contains("Break " & tag, Site.GetPage("/Setup/SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID?TemplateID=" & template))
+        ' J326: the template goes with its vacations.
+        Site.Post("/Setup/SchoolTrackTemplate/Delete/" & template)
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpTemplateSchoolTrack"" WHERE ""TemplateSchoolTrackID"" = @p0) + " &
+            "(SELECT count(*) FROM ""tlkpTemplateSchoolTrackVacation"" WHERE ""TemplateSchoolTrackID"" = @p0)", CInt(template))))
     End Sub
 
     <Fact>

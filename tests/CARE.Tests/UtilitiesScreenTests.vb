@@ -74,6 +74,28 @@ Public Class UtilitiesScreenTests
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
     End Sub
 
+    ''' <summary>J347/J356: a user who has signed in (its preferences) and has a division is deleted on either security screen,
+    ''' with them; a user the audit log names is refused.</summary>
+    <Fact>
+    Public Sub AUserIsDeletedWithItsPreferencesAndDivisionsUnlessTheAuditLogNamesIt()
+        Dim own = "SELECT (SELECT count(*) FROM ""tlkpUser"" WHERE ""UserID"" = @p0) + (SELECT count(*) FROM ""tlkpUserPreference"" WHERE ""UserID"" = @p0) + " &
+                  "(SELECT count(*) FROM ""tlnkUserDivision"" WHERE ""UserID"" = @p0)"
+        Dim users = Enumerable.Range(0, 3).Select(Function(i) NewUser(1, Nothing)).ToList()
+        Dim ids = users.Select(Function(logon) CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon))).ToList()
+        For i = 0 To 2
+            SignIn(users(i), "Passw0rd1")
+            Sql("INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (@p0, 1)", ids(i))
+            Assert.True(CLng(Sql(own, ids(i))) > 2)
+        Next
+        Assert.Equal("true", Site.Post("/Utilities/Security/DeleteUser", "id", ids(0).ToString()))
+        Assert.Equal("User deleted.", Site.Post("/Security/Group/DeleteUser", "userid", ids(1).ToString()))
+        Assert.Equal(0L, CLng(Sql(own, ids(0))) + CLng(Sql(own, ids(1))))
+
+        Sql("SELECT ""sinsAuditLog""(@p0, 'Family', 'Edit')", ids(2))
+        Assert.Equal("User has added data to system and cannot be deleted.", Site.Post("/Utilities/Security/DeleteUser", "id", ids(2).ToString()))
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tlkpUser"" WHERE ""UserID"" = @p0", ids(2))))
+    End Sub
+
     <Fact>
     Public Sub UsersAreFoundAndTheirLocksCleared()
         Dim logon = NewUser(1, Nothing)
