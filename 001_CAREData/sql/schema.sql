@@ -5185,8 +5185,9 @@ END$$;
 -- ledgers and their archives, attendance, a provider's schedules, a schedule's payment entries, queue, fixed fees and fee
 -- entries, a district's schools, a template's tracks. A user takes along only its preferences, divisions, specialist
 -- links and restricted rights; data it added (and the audit log) keeps it (SecurityController: it cannot be deleted
--- then). The audit log keeps its rows when the family, child, schedule or provider goes (ON DELETE SET NULL). A working
--- schedule row's days the model deletes with it: CAREModel.ssdl names that key, so the model deletes the days first.
+-- then). The audit log keeps its rows when the family, child, schedule or provider goes (ON DELETE SET NULL). The model
+-- knows these cascades (CAREModel.csdl OnDelete; CAREModel.ssdl names their keys, so rows the model holds, such as a
+-- working schedule row's days, are deleted before their parent and not found gone by the model's own delete).
 -- Left out where the code writes keys that name no row: 0 for none in the family fee work tables' and ledgers' care
 -- time, rate type, transaction type and program, in a notice's child without a provider and in a family reminder without
 -- a specialist; certificate type 15 of the bulk certificates, which no certificate report type names; the agency image
