@@ -43,6 +43,27 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
 
+    ''' <summary>J023: a family is deleted with its contact, case note and child; a family with a fee in the ledger is refused.</summary>
+    <Fact>
+    Public Sub FamilyIsDeletedWithItsOwnRowsAndRefusedWithAFee()
+        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
+        Dim id = AddFamily("Del" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyContact/Create?parentId=" & id, "FamilyID", id.ToString(), "ParentTypeID", "1", "ContactTypeID", "1", "Detail", "(555) 123-4567")
+        Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", "a note")
+        ChildProviderData.NewChild(Site, id, "Kid" & TestData.UniqueText())
+        Dim own = "SELECT (SELECT count(*) FROM ""tlnkFamilyCommunication"" WHERE ""FamilyID"" = {0}) || ' ' || (SELECT count(*) FROM ""tlnkFamilyNotes"" WHERE ""FamilyID"" = {0}) || ' ' || " &
+                  "(SELECT count(*) FROM ""tblChild"" WHERE ""FamilyID"" = {0}) || ' ' || (SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = {0})"
+        Assert.Equal("1 1 1 1", Sql(String.Format(own, id)))
+        Assert.Contains("The family was successfully deleted.", Site.Post("/CaseManagement/Family/Delete/" & id))
+        Assert.Equal("0 0 0 0", Sql(String.Format(own, id)))
+
+        Dim billed = AddFamily("Fee" & TestData.UniqueText())
+        Sql("INSERT INTO ""tblARLedger"" (""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
+            "SELECT 0, 0, '2026-01-01', " & billed & ", 5, 0, min(""UserID""), false FROM ""tlkpUser""")
+        Assert.Contains("This Family has family fees in the system. The Family cannot be deleted.", Site.Post("/CaseManagement/Family/Delete/" & billed))
+        Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = " & billed)))
+    End Sub
+
     ''' <summary>A parent's SSN may stand on one family only: a second family with it is refused, naming the first.</summary>
     <Fact>
     Public Sub DuplicateParentSSNIsRefused()
@@ -182,6 +203,29 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilyNOA/Delete?parentId=" & id & "&familyID=" & id & "&ID=" & copyID)
         Assert.Equal(1, Regex.Matches(Site.GetPage("/CaseManagement/Family/NOA/" & id), Regex.Escape(text)).Count)
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
+    End Sub
+
+    ''' <summary>J035: a notice with a child, a schedule, a required document and an ST1-09 referral is deleted with them, and so is its copy.</summary>
+    <Fact>
+    Public Sub NoticeIsDeletedWithItsChildrenSchedulesDocumentsAndReferral()
+        Dim id = AddFamily("Noa" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", "n", "FamilyNOATypeID", "5")
+        Dim noaID = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
+        Dim childID = ChildProviderData.NewChild(Site, id, "Kid" & TestData.UniqueText())
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Sql(String.Format("INSERT INTO ""tlnkFamilyNOAChildProvider"" (""FamilyNOAID"", ""ChildID"", ""ProviderID"") VALUES ({0}, {1}, {2});
+            INSERT INTO ""tlnkFamilyNOAChildSchedule"" (""FamilyNOAID"", ""ScheduleID"") VALUES ({0}, {3});
+            WITH d AS (INSERT INTO ""tlkpRequiredDocument"" (""RequiredDocument"", ""Inactive"") VALUES ('Pay stubs', false) RETURNING ""RequiredDocumentID"")
+            INSERT INTO ""tlnkFamilyNOARequiredDocument"" (""FamilyNOAID"", ""RequiredDocumentID"") SELECT {0}, ""RequiredDocumentID"" FROM d;
+            INSERT INTO ""tlnkFamilyNOA_TALREVAN_ST109"" (""FamilyNOAID"", ""Providername"", ""DueDate"") VALUES ({0}, 'P', '2026-04-01')", noaID, childID, providerID, scheduleID))
+        Dim copyID = CInt(Regex.Match(Site.GetPage("/CaseManagement/FamilyNOA/CopyNOA/" & noaID), """newNOAID"":(\d+)").Groups(1).Value)
+        For Each notice In {copyID, noaID}
+            Assert.Contains("The Family NOA was successfully deleted.", Site.Post("/CaseManagement/FamilyNOA/Delete/" & notice & "?familyID=" & id))
+        Next
+        Dim left = "(SELECT count(*) FROM ""{0}"" WHERE ""FamilyNOAID"" IN ({1}, {2}))"
+        Assert.Equal(0L, CLng(Sql("SELECT " & String.Join(" + ", {"tlnkFamilyNOA", "tlnkFamilyNOAChildProvider", "tlnkFamilyNOAChildSchedule", "tlnkFamilyNOARequiredDocument", "tlnkFamilyNOA_TALREVAN_ST109"}.
+                                                    Select(Function(t) String.Format(left, t, noaID, copyID))))))
     End Sub
 
     ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
