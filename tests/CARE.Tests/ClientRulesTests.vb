@@ -52,6 +52,10 @@ Public Class ClientRulesTests
         ' A field the form does not have, or an empty date it may leave empty, fails nothing; one it must fill does.
         Assert.Equal("[]", Check("{Year: '2024', Days: '-3.5', Start: '2024-02-29', Stop: '', Name: 'abc'}", "[]"))
         Assert.Equal("[""A valid stop date is required.""]", Check("{Stop: ''}", "['Stop']"))
+        ' A form's field is its rule's whatever the case of its name, as the model binder reads it (Child Add's familyID).
+        engine.Execute("var form = {elements: [{name: 'familyID', value: ' 0 ', type: 'text'}]};")
+        Assert.Equal("[""You must select a family.""]", engine.Execute("JSON.stringify(care.check([{Kind:'ValidateGreaterThanZero', Field:'FamilyID', Message:'You must select a family.'}], " &
+            "function (f) { return care.fieldValues(form, f); }, function () { return false; }))").GetCompletionValue().ToString())
 
         Dim Outcome = Function(status As Integer, type As String, text As String) engine.Execute(
             "care.outcome(" & status & ", '" & type & "', " & Newtonsoft.Json.JsonConvert.SerializeObject(text) & ")").GetCompletionValue().ToString()

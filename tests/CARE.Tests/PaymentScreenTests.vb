@@ -60,7 +60,10 @@ Public Class PaymentScreenTests
         c.Queue()
         Site.Post(Area & "ProviderPaymentQueue/AddPPQLock")
         Try
-            Assert.Contains("The queue is locked by", Site.GetPage(Area & "ProviderPaymentQueue"))
+            Dim queue = Site.GetPage(Area & "ProviderPaymentQueue")
+            Assert.Contains("The queue is locked by", queue)
+            ' Review lists the queue within the screen (its script calls ShowDetail), not on a page of its own.
+            Assert.Contains("<form data-call method=""get"" action=""/ProviderPayment/ProviderPaymentQueue/ShowDetail"">", queue)
             Dim criteria = $"divisionID=0&childID={c.Child}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"
             Dim detail = Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria)
             Assert.Equal(2, CountOf(detail, "class=""queue-row"""))

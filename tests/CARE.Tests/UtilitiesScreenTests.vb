@@ -254,9 +254,13 @@ Public Class UtilitiesScreenTests
         Dim divisionID = CInt(Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('T', 'Test', false, false) RETURNING ""DivisionID"""))
         Dim familyID = NewFamily(Nothing, divisionID)
         Dim taskID = Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('Recertify', true, false, false) RETURNING ""ComplianceTaskID""").ToString()
-        Assert.Contains("""result"":true", Site.Post("/Utilities/ComplianceBatch/CreateBatch", "DivisionID", divisionID.ToString(), "ComplianceTaskID", taskID,
+        Dim Batch = Function(scheduleDateTo As String) Site.Post("/Utilities/ComplianceBatch/CreateBatch", "DivisionID", divisionID.ToString(), "ComplianceTaskID", taskID,
                         "ComplianceTypeID", "", "SpecialistID", "", "DueDate", "2027-01-31", "TermDenied", "0", "EffectiveDate", "2026-12-01",
-                        "ScheduleDateFrom", "", "SchedudleDateTo", "", "ProviderID", "", "ProviderTypeID", "", "SpecialistAssignedID", "0"))
+                        "ScheduleDateFrom", "", "ScheduleDateTo", scheduleDateTo, "ProviderID", "", "ProviderTypeID", "", "SpecialistAssignedID", "0")
+        ' The end of the schedules' range (the field its rule names) reaches the procedure: the family has no schedule up to it.
+        Batch("01/01/2000")
+        Assert.Equal(0L, Sql("SELECT count(*) FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = @p0", familyID))
+        Assert.Contains("""result"":true", Batch(""))
         Assert.Equal(1L, Sql("SELECT count(*) FROM ""tblFamilyCompliance"" c JOIN ""tblFamilyComplianceTask"" t USING (""FamilyComplianceID"") " &
                              "WHERE c.""FamilyID"" = @p0 AND t.""ComplianceTaskID"" = @p1", familyID, CInt(taskID)))
     End Sub

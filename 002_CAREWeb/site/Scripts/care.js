@@ -1,9 +1,9 @@
 // CARE's page script, loaded on every page by Views/Shared/_ClientRules.ascx (Site.Master).
 // 1. The controller's client-side rules (ViewData "ClientSideValidations", given here as careRules) are checked
 //    before a form posts: a failed rule's message shows above the form, and the form does not post.
-// 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing): it is called
-//    from here, its outcome (the action's message or text, else that it is done) shows above the form, and the
-//    page's content is read again, so what it lists is up to date.
+// 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing), as does a
+//    submit button so marked to its formaction: it is called from here, its outcome (the action's message or text,
+//    else that it is done) shows above the form, and the page's content is read again, so what it lists is up to date.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -97,17 +97,20 @@ var care = (function () {
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
     }
 
-    if (typeof document === "undefined") return { fails: fails, check: check, outcome: outcome };
-
     function trim(s) { return String(s).replace(/^\s+|\s+$/g, ""); }
+
+    // Whether an element is a field of a name (or id), whatever its case, as the model binder reads it.
+    function named(e, field) { return [e.name, e.id].some(function (n) { return !!n && n.toLowerCase() === field.toLowerCase(); }); }
 
     // A form's fields of a name (or id): their values, a box or choice that is not ticked giving none.
     function fieldValues(form, field) {
-        var els = [].filter.call(form.elements, function (e) { return e.name === field || e.id === field; });
+        var els = [].filter.call(form.elements, function (e) { return named(e, field); });
         if (!els.length) return null;
         var vals = els.filter(function (e) { return !/^(checkbox|radio)$/.test(e.type) || e.checked; }).map(function (e) { return trim(e.value); });
         return vals.length ? vals : [""];
     }
+
+    if (typeof document === "undefined") return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
 
     function show(form, messages, cls, html) {
         [].forEach.call(form.parentNode.querySelectorAll(".care-outcome"), function (e) { e.parentNode.removeChild(e); });
@@ -121,8 +124,9 @@ var care = (function () {
     // Calls a form's action from the page; the outcome shows above the form (above the list it is in), and the lists
     // of the page (its tables) are read again; where the page's content has changed shape, all of it.
     function call(form, submitter) {
-        var data = new FormData(form), r = new XMLHttpRequest(), url = form.getAttribute("action") || location.href;
-        var get = /^get$/i.test(form.getAttribute("method") || ""), holder = form.parentNode.closest("table") || form;
+        var at = function (a) { return submitter && submitter.hasAttribute("form" + a) ? submitter.getAttribute("form" + a) : form.getAttribute(a); };
+        var data = new FormData(form), r = new XMLHttpRequest(), url = at("action") || location.href;
+        var get = /^get$/i.test(at("method") || ""), holder = form.parentNode.closest("table") || form;
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
         r.open(get ? "GET" : "POST", url);
@@ -177,12 +181,12 @@ var care = (function () {
         if (e.defaultPrevented) return;
         // A form marked novalidate (a search) is not checked against the rules of the records it finds.
         var messages = form.noValidate ? [] : check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
-            return [].some.call(form.elements, function (el) { return (el.name === f || el.id === f) && el.hasAttribute("data-required"); });
+            return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
         });
         show(form, messages, "errors");
         if (messages.length) { e.preventDefault(); return; }
-        if (form.hasAttribute("data-call")) { e.preventDefault(); call(form, e.submitter); }
+        if (form.hasAttribute("data-call") || (e.submitter && e.submitter.hasAttribute("data-call"))) { e.preventDefault(); call(form, e.submitter); }
     });
     document.addEventListener("DOMContentLoaded", applyProperties);
-    return { fails: fails, check: check, outcome: outcome };
+    return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
 })();

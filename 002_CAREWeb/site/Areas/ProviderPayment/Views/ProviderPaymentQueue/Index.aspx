@@ -35,7 +35,7 @@
         </p>
     <% End Sub %>
     <h3>Review</h3>
-    <form method="get" action="<%= Url.Action("ShowDetail") %>">
+    <form data-call method="get" action="<%= Url.Action("ShowDetail") %>">
         <% criteria(False) %>
         <input type="submit" value="Show" />
     </form>

@@ -11,7 +11,7 @@
         <p><label for="SpecialistID">Specialist ID</label> <%= Html.TextBox("SpecialistID") %>
            <label for="SpecialistAssignedID">Assign to the family's specialist</label> <select id="SpecialistAssignedID" name="SpecialistAssignedID"><option value="1">Yes</option><option value="0">No</option></select></p>
         <p><label for="ScheduleDateFrom">Schedules starting from</label> <%= Html.TextBox("ScheduleDateFrom") %>
-           <label for="SchedudleDateTo">to</label> <%= Html.TextBox("SchedudleDateTo") %>
+           <label for="ScheduleDateTo">to</label> <%= Html.TextBox("ScheduleDateTo") %>
            <label for="ProviderID">Provider ID</label> <%= Html.TextBox("ProviderID") %>
            <label for="ProviderTypeID">Provider type ID</label> <%= Html.TextBox("ProviderTypeID") %></p>
         <input type="submit" value="Create batch" />

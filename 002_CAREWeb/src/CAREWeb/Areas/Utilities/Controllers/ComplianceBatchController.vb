@@ -60,7 +60,7 @@ Public Class ComplianceBatchController
         sqlParameters.Add(New SqlParameter("@criTermDenied", form("TermDenied")))
         sqlParameters.Add(New SqlParameter("@criEffectiveDate", form("EffectiveDate")))
         sqlParameters.Add(New SqlParameter("@criScheduleDateFrom", Global.CAREWeb.Utilities.DefaultIfEmpty(form("ScheduleDateFrom"), DBNull.Value)))
-        sqlParameters.Add(New SqlParameter("@criScheduleDateTo", Global.CAREWeb.Utilities.DefaultIfEmpty(form("SchedudleDateTo"), DBNull.Value)))
+        sqlParameters.Add(New SqlParameter("@criScheduleDateTo", Global.CAREWeb.Utilities.DefaultIfEmpty(form("ScheduleDateTo"), DBNull.Value)))
         sqlParameters.Add(New SqlParameter("@criProviderID", Global.CAREWeb.Utilities.DefaultIfEmpty(form("ProviderID"), DBNull.Value)))
         sqlParameters.Add(New SqlParameter("@criProviderTypeID", Global.CAREWeb.Utilities.DefaultIfEmpty(form("ProviderTypeID"), DBNull.Value)))
         sqlParameters.Add(New SqlParameter("@criSpecialistAssignedID", form("SpecialistAssignedID")))
