@@ -34,6 +34,11 @@ Public Class AttendanceFeeScreenTests
         Return Regex.Match(page, "id=""" & id & """>([^<]*)<").Groups(1).Value
     End Function
 
+    ''' <summary>The address a button of the screen at the menu's address calls (a submit button's formaction).</summary>
+    Private Function Button(screen As String, text As String) As String
+        Return Regex.Match(Site.GetPage(screen), "formaction=""([^""]*)""[^>]*>" & text & "<").Groups(1).Value
+    End Function
+
     Private Function March(d As AttendanceFeeData) As String()
         Return {"ChildID", d.ChildID, "ProviderID", d.ProviderID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "View", "1", "AttView", "1"}
     End Function
@@ -46,7 +51,7 @@ Public Class AttendanceFeeScreenTests
     Public Sub J076_MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
         Dim d As New AttendanceFeeData
         Assert.Contains("name=""StartDate""", Site.GetPage("/AttendanceTracking/AttendanceEntry/Index?AttendanceView=1"))
-        Assert.Contains("""isValidRights"":1", Site.Post("/AttendanceTracking/AttendanceEntry/CalculateAttendance", March(d)))
+        Assert.Contains("""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
         Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
         Assert.Equal(31, Regex.Matches(grid, "class=""day""").Count)
         Assert.Equal(21, Regex.Matches(grid, "name=""TimeIn_").Count)
@@ -120,7 +125,7 @@ Public Class AttendanceFeeScreenTests
     Public Sub J082_FeesAreCalculatedEditedSubmittedToTheQueueAndADuplicateFlagged()
         Dim d As New AttendanceFeeData
         Dim criteria As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "PreviouslyBilled", "2"}
-        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeEntry/Calculate", criteria))
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Calculate"), criteria))
         Dim summary = Site.GetPage($"/FamilyFee/FamilyFeeEntry/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(summary, "grandtotal"))
         Dim line = CInt(AttendanceFeeData.Scalar("SELECT ""ResultID"" FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
@@ -140,7 +145,7 @@ Public Class AttendanceFeeScreenTests
         AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
                                   d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Assert.Equal("84.00", Value(Site.GetPage($"/FamilyFee/FamilyFeeQueue/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025"), "grandtotal"))
-        Site.Post("/FamilyFee/FamilyFeeQueue/Submit", "DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025")
+        Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), "DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025")
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(84D, d.Balance())
         Assert.Equal(New Date(2025, 4, 1), CDate(AttendanceFeeData.Scalar("SELECT ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
@@ -154,7 +159,7 @@ Public Class AttendanceFeeScreenTests
         Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "CK" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", payment,
                        "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
         Assert.Contains("name=""transactionAmount""", Site.GetPage("/FamilyFee/CashReceiptEntry/Index"))
-        Assert.Contains("""amountRemaining"":0", Site.Post("/FamilyFee/CashReceiptEntry/AutoApply", receipt))
+        Assert.Contains("""amountRemaining"":0", Site.Post(Button("/FamilyFee/CashReceiptEntry", "Auto apply"), receipt))
         Dim invoices = Site.GetPage("/FamilyFee/CashReceiptEntry/ShowDetail?" & SiteFixture.Form(receipt))
         Assert.Equal("$84.00", Value(invoices, "due"))
         Assert.Equal("$60.00", Value(invoices, "applied"))
@@ -177,7 +182,7 @@ Public Class AttendanceFeeScreenTests
         d.PostMarchFees()
         d.SetIncome(5000)
         Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
-        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria))
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Calculate"), criteria))
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
         Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria)
         Assert.Equal(189D, d.Balance())

@@ -12,25 +12,26 @@
     <% If v = 2 Then %>
         <label>Provider ID <input name="ProviderID" /></label> <label>Child ID <input name="ChildID" /></label>
         <label>Classroom ID <input name="ClassroomID" /></label> <label>Date <input name="AttendanceDate" value="<%= d("StopDate") %>" /></label>
-        <button type="button" onclick="run('CalculateAttendanceDaily','ShowDetail_Daily')">Calculate</button>
+        <button formaction="<%= Url.Action("CalculateAttendanceDaily") %>" data-show="<%= Url.Action("ShowDetail_Daily") %>">Calculate</button>
     <% ElseIf v = 3 Then %>
         <label>Provider ID <input name="ProviderID" /></label> <label>Classroom ID <input name="ClassroomIDCriteria" /></label>
-        <label>Start <input name="StartDateCriteria" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDateCriteria" value="<%= d("StopDate") %>" /></label>
+        <label>Start <input name="StartDateCriteria" id="StartDate_Criteria" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDateCriteria" id="StopDate_Criteria" value="<%= d("StopDate") %>" /></label>
         <input type="hidden" name="AttendanceEntered" value="0" />
-        <button type="button" onclick="bulk('CalculateBulkAttendance')">Calculate</button>
-        <button type="button" onclick="bulk('SubmitAttendanceBulk')">Submit</button>
-        <button type="button" onclick="bulk('ClearBulk')">Clear</button>
+        <button formaction="<%= Url.Action("CalculateBulkAttendance") %>">Calculate</button>
+        <button formaction="<%= Url.Action("SubmitAttendanceBulk") %>">Submit</button>
+        <button formaction="<%= Url.Action("ClearBulk") %>">Clear</button>
     <% Else %>
         <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" /></label>
         <% If v = 4 Then %><label>Classroom ID <input name="ClassroomID" /></label><% End If %>
         <label>Start <input name="StartDate" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate") %>" /></label>
         <input type="hidden" name="AttView" value="<%= v %>" />
-        <button type="button" onclick="run('<%= If(v = 4, "CalculateBulkAttendance", "CalculateAttendance") %>','ShowDetail')">Calculate</button>
+        <button formaction="<%= Url.Action(If(v = 4, "CalculateBulkAttendance", "CalculateAttendance")) %>" data-show="<%= Url.Action("ShowDetail") %>">Calculate</button>
     <% End If %>
     </form>
     <div id="message"></div>
     <div id="detail"></div>
     <script type="text/javascript">
+        // The buttons submit the criteria, so their rules run first (Scripts/care.js), and their action is then called here:
         // Calculate posts the criteria, then the detail grid is loaded below; bulk actions show their answer.
         function body() { return new URLSearchParams(new FormData(document.getElementById('criteria'))); }
         function bulk(action) {
@@ -43,5 +44,11 @@
                 return fetch(show, { method: 'POST', body: body() });
             }).then(function (r) { return r.text(); }).then(function (t) { document.getElementById('detail').innerHTML = t; });
         }
+        window.addEventListener('submit', function (e) {
+            var b = e.submitter;
+            if (e.defaultPrevented || e.target.id !== 'criteria' || !b) return;
+            e.preventDefault();
+            if (b.hasAttribute('data-show')) run(b.getAttribute('formaction'), b.getAttribute('data-show')); else bulk(b.getAttribute('formaction'));
+        });
     </script>
 </asp:Content>

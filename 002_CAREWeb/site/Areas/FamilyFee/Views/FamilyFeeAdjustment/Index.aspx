@@ -4,8 +4,8 @@
     <p>Accounting closing date: <%= Html.Encode(ViewData("AccountClosingDate"))%></p>
     <% ViewData("Criteria") = "<label>Program group ID <input name=""ProgramGroupID"" /></label> <input type=""hidden"" name=""Variable"" value=""0"" /> <label>Transaction date <input name=""TransactionDate"" value=""" & Date.Today.ToString("MM/dd/yyyy") & """ /></label>" %>
     <% Html.RenderPartial("_Criteria") %>
-    <p><button type="button" onclick="act('Calculate')">Calculate</button> <button type="button" onclick="show('ShowDetail')">Show</button>
-       <button type="button" onclick="act('Post')">Post</button> <button type="button" onclick="act('Clear')">Clear</button>
+    <p><button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Calculate") %>">Calculate</button> <button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button>
+       <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Post") %>">Post</button> <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Clear") %>">Clear</button>
        <button form="criteria" formmethod="post" formaction="<%= Url.Action("DisplayReport", "FamilyFeeAdjustmentReport", New With {.area = "Reports"}) %>">Print summary</button>
        <button form="criteria" formmethod="post" formaction="<%= Url.Action("PrintExceptionReport", "FamilyFeeAdjustmentReport", New With {.area = "Reports"}) %>">Print exceptions</button></p>
 </asp:Content>

@@ -3,9 +3,9 @@
     <h2>Family Fee Entry</h2>
     <% ViewData("Criteria") = "<label>Previously billed <select name=""PreviouslyBilled""><option value=""2"">Both</option><option value=""0"">Not billed</option><option value=""1"">Billed</option></select></label>" %>
     <% Html.RenderPartial("_Criteria") %>
-    <p><button type="button" onclick="act('Calculate')">Calculate</button> <button type="button" onclick="show('ShowDetail')">Show</button>
-       <button type="button" onclick="act('CheckDuplicate')">Check duplicates</button> <button type="button" onclick="act('Submit')">Submit to queue</button>
-       <button type="button" onclick="act('Clear')">Clear</button>
+    <p><button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Calculate") %>">Calculate</button> <button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button>
+       <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("CheckDuplicate") %>">Check duplicates</button> <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Submit") %>">Submit to queue</button>
+       <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Clear") %>">Clear</button>
        <button form="criteria" formmethod="post" formaction="<%= Url.Action("DisplayFamilyFeeDuplicateReport", "FamilyFeeDuplicateReport", New With {.area = "Reports"}) %>">Print duplicates</button>
        <% If ViewData("FFQueueRights") IsNot Nothing AndAlso ViewData("FFQueueRights").CanView Then %><%= Html.ActionLink("Fee queue", "Index", "FamilyFeeQueue")%><% End If %></p>
 </asp:Content>

@@ -3,7 +3,7 @@
     <h2>Family Fee Queue</h2>
     <p>Accounting closing date: <%= Html.Encode(ViewData("AccountClosingDate"))%></p>
     <% Html.RenderPartial("_Criteria") %>
-    <p><button type="button" onclick="show('ShowDetail')">Show</button> <button type="button" onclick="act('Submit')">Post</button>
-       <button type="button" onclick="act('Clear')">Delete the filtered set</button>
+    <p><button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button> <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Submit") %>">Post</button>
+       <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Clear") %>">Delete the filtered set</button>
        <% If ViewData("FFHistoryRights") IsNot Nothing AndAlso ViewData("FFHistoryRights").CanView Then %><%= Html.ActionLink("Fee history", "Index", "FamilyFeeHistory")%><% End If %></p>
 </asp:Content>

@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- The fee screens' selection criteria, and a few lines that post them to an action and show its answer. --%>
+<%-- The fee screens' selection criteria; their buttons (data-call) call an action with them and show its answer. --%>
 <% Dim d = Function(k As String) If(ViewData(k) Is Nothing, "", CDate(ViewData(k)).ToString("MM/dd/yyyy")) %>
 <form id="criteria" method="get">
     <label>Division ID <input name="DivisionID" value="1" /></label> <label>Family ID <input name="FamilyID" /></label>
@@ -9,14 +9,3 @@
     <% If ViewData("InvoiceDate") IsNot Nothing Then %><label>Invoice date <input name="InvoiceDate" value="<%= d("InvoiceDate") %>" /></label><% End If %>
     <% If ViewData("Criteria") IsNot Nothing Then %><%= ViewData("Criteria") %><% End If %>
 </form>
-<div id="message"></div>
-<div id="detail"></div>
-<script type="text/javascript">
-    function criteria() { return new URLSearchParams(new FormData(document.getElementById('criteria'))); }
-    function act(action) {
-        fetch(action, { method: 'POST', body: criteria() }).then(function (r) { return r.text(); }).then(function (t) { document.getElementById('message').textContent = t; });
-    }
-    function show(action) {
-        fetch(action + '?' + criteria()).then(function (r) { return r.text(); }).then(function (t) { document.getElementById('detail').innerHTML = t; });
-    }
-</script>
