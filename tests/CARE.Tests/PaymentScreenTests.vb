@@ -22,11 +22,14 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub ProviderPaymentEntryCalculatesFromAttendanceAndSubmitsToTheQueue()
         Dim c = PaymentCase.Create()
-        Assert.Contains("Provider Payment Entry", Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"))
+        ' The menu's provider view: its duplicate check reads the provider as ProviderID_filter; the date rules name StartDate_filter.
+        Dim check = Text.RegularExpressions.Regex.Match(Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"), "CheckDuplicatePayment"">.*?</form>", Text.RegularExpressions.RegexOptions.Singleline).Value
+        Assert.Contains("name=""ProviderID_filter""", check)
+        Assert.Contains("id=""StartDate_filter""", check)
         Dim dates = "startDate=10/1/2026&stopDate=10/31/2026"
         Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
         Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))
-        Dim entry = $"View=0&ChildID={c.Child}&ProviderID={c.Provider}&{October}"
+        Dim entry = $"View=1&ChildID={c.Child}&ProviderID={c.Provider}&ProviderID_filter={c.Provider}&{October}"
         Assert.Contains("""isValidRights"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=2"))
         ' Three days of care (19 hours: full time) at the RMR (45, not the schedule's 50) less the co-payment of 5 a day.
         Dim detail = Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&{dates}")
@@ -34,7 +37,7 @@ Public Class PaymentScreenTests
         Assert.Contains("Family fee 15.00", detail)
         Assert.Contains("""duplicatePymnt"":0", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
 
-        Dim index = Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/SubmitPayment?PPEntryView=0", entry & "&ControlNumber=PE" & c.Child)
+        Dim index = Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/SubmitPayment?PPEntryView=1", entry & "&ControlNumber=PE" & c.Child)
         Assert.Contains("Submitted under control number PE" & c.Child, index)
         Assert.Equal(120D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ControlNumber"" = 'PE{c.Child}'")))
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
