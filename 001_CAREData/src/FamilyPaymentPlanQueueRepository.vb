@@ -108,7 +108,7 @@ Public Class FamilyPaymentPlanQueueRepository : Inherits EntityListRepository(Of
         params.Add(New SqlParameter("@criPaymentPlanQueueID", ID))
         params.Add(New SqlParameter("@criUserID", UserID))
 
-        Return New DatabaseUtilities(CAREDataRepository.Entities.Connection).ExecuteProcedure("sinsFamilyPaymentPlan", params.ToArray) <> 0
+        Return New DatabaseUtilities(CAREDataRepository.Entities.Connection).ExecuteProcedure("sinsFamilyPaymentPlan", params.ToArray) = 0
     End Function
 
     Public Function ValidateFutureActivity(ByVal ID As Integer) As Integer

@@ -491,7 +491,7 @@ Public Class ProviderPaymentQueueRepository
                     parameters.Add(New SqlClient.SqlParameter("@criPostUserID", Me.UserID))
 
                     Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                    Return DatabaseUtilities.ExecuteProcedure("sinsAPLedger", parameters.ToArray)
+                    Return DatabaseUtilities.ExecuteProcedure("sinsAPLedger", parameters.ToArray) = 0
                 Else
                     Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
                 End If

@@ -75,10 +75,10 @@ Public Class RateBookDetailDescriptionRepository
     End Function
 
     ''' <summary>
-    ''' True when at least one RateBookDetail row has an ID equal to the given id.
+    ''' True when at least one RateBookDetail row has the given description.
     ''' </summary>
     Public Function HasAssignedRecords(ByVal id As Integer) As Boolean
-        Return (Entities.RateBookDetails.Where(Function(e) e.ID = id).ToList.Count > 0)
+        Return (Entities.RateBookDetails.Where(Function(e) e.RateBookDetailDescriptionID = id).ToList.Count > 0)
     End Function
 
 End Class

@@ -70,8 +70,8 @@ Public Class PaymentScreenTests
             Site.Post(Area & "ProviderPaymentQueue/Hold", "providerID", c.Provider, "childID", c.Child, "programID", c.Program,
                       "startDate", "10/1/2026", "stopDate", "11/30/2026", "userID", "1")
             Assert.Contains("<span id=""TotalOnHold"">200.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
-            Site.Post(Area & "ProviderPaymentQueue/Post", "divisionID", "0", "childID", c.Child, "payFamily", "2", "onHold", "2", "fixedPayments", "2",
-                      "methodOfPayment", "0", "voucherDate", "12/1/2026")
+            Assert.Contains("""success"":true", Site.Post(Area & "ProviderPaymentQueue/Post", "divisionID", "0", "childID", c.Child, "payFamily", "2", "onHold", "2", "fixedPayments", "2",
+                      "methodOfPayment", "0", "voucherDate", "12/1/2026"))
             Assert.Equal(880D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child} AND ""LedgerDate"" = '2026-12-01'")))
             Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(DISTINCT ""VoucherID"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}")))
             Assert.Equal(True, CBool(PaymentCase.Scalar($"SELECT bool_and(""OnHold"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
