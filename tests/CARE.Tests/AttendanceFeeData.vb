@@ -38,10 +38,6 @@ Friend Class AttendanceFeeData
         Execute("INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"",""FamilySize"",""FamilyIncome"",""PTFee"",""FTFee"",""Percentile"") VALUES
             ('2024-07-01',@p0,3000,3,6,0),('2024-07-01',@p0,3500,4,8,0),('2024-07-01',@p0,5000,9,18,0)", FamilySize)
         SetIncome(4000)
-        ' The transaction types the fee posting uses: F fees, A adjustments.
-        Execute("INSERT INTO ""tlkpTransactionType"" (""TransactionType"",""TransactionTypeCode"",""ShowInCashReceiptEntry"")
-            SELECT t, c, c <> 'F' FROM (VALUES ('FEE','F'),('ADJUSTMENT','A'),('PAYMENT','P')) v(t, c)
-            WHERE NOT EXISTS (SELECT 1 FROM ""tlkpTransactionType"" x WHERE trim(x.""TransactionTypeCode"") = c)")
     End Sub
 
     ''' <summary>The family's income from January 2025.</summary>

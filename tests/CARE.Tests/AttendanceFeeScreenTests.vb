@@ -150,7 +150,7 @@ Public Class AttendanceFeeScreenTests
     Public Sub J080_ACashReceiptIsAppliedToTheInvoicePostedAndPrinted()
         Dim d As New AttendanceFeeData
         Dim invoice = d.PostMarchFees()
-        Dim payment = CInt(AttendanceFeeData.Scalar("SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = 'P'"))
+        Dim payment = CInt(AttendanceFeeData.Scalar("SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = '02'"))
         Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "CK" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", payment,
                        "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
         Assert.Contains("name=""transactionAmount""", Site.GetPage("/FamilyFee/CashReceiptEntry/Index"))
@@ -181,6 +181,9 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
         Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria)
         Assert.Equal(189D, d.Balance())
+        ' Posted under the adjustment type, it is counted by the next Calculate, which offers it no more.
+        Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria)
+        Assert.Equal("0.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
     End Sub
 
     <Fact>
@@ -276,7 +279,7 @@ Public Class AttendanceFeeCalculationTests
         AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => '2025-04-01', ""criStopDate"" => '2025-04-30', ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1), ""spAR_InsertLedger""(""criFamilyID"" => @p0, ""criInvoiceDate"" => '2025-05-01')", d.FamilyID)
         Dim april = CInt(AttendanceFeeData.Scalar("SELECT max(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(172D, d.Balance()) ' 84 for March, 22 April weekdays at 4
-        AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', (SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = 'P'), NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
+        AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', (SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = '02'), NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
         Dim applied = AttendanceFeeData.Row("SELECT sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p1), sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p2) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0", d.FamilyID, march, april)
         Assert.Equal({84D, 16D}, {CDec(applied(0)), CDec(applied(1))})
         Assert.Equal(0D, CDec(AttendanceFeeData.Scalar("SELECT * FROM ""sfrmCashReceiptEntry_TransactionAmountRemaining""(@p0, @p1, 100)", d.FamilyID, "R" & d.FamilyID)))

@@ -135,7 +135,6 @@ Public Class FamilyScreenTests
     <InlineData("Contact", "/CaseManagement/FamilyContact/", "Extension", "ParentTypeID|1|ContactTypeID|1|Detail|(555) 123-4567")>
     Public Sub SubScreenAddsEditsAndDeletesTheFamilysRows(tab As String, path As String, markerField As String, fields As String)
         Sql("INSERT INTO ""tlkpStatus"" (""StatusID"", ""Status"", ""StatusCode"", ""RedFlag"", ""StatusInactive"") VALUES (1, 'Test status', 'T', false, false) ON CONFLICT DO NOTHING")
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Sub" & TestData.UniqueText())
         Dim screen = String.Format(path, id)
         Dim marker = "m" & TestData.UniqueText()
@@ -362,7 +361,7 @@ Public Class FamilyScreenTests
         ' The queued plan's page offers its Post.
         Assert.Contains("action=""/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID & """", queued)
         Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
-        Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID)
+        Assert.Equal("True", Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID))
 
         Assert.Equal(0D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""InvoiceID"" = " & invoice)))
         Assert.Equal("33.3300,33.3300,33.3400", CStr(Sql("SELECT string_agg(""Total""::text, ',' ORDER BY ""InvoiceDate"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND ""Total"" > 0 AND ""InvoiceID"" <> " & invoice)))
@@ -478,12 +477,12 @@ Public Class FamilyScreenTests
     ''' line; changed to a school need, then deleted.</summary>
     <Fact>
     Public Sub ServiceNeedIsSavedWithItsContactAndSchedule()
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim need = CInt(Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID"""))
         Dim id = AddFamily("Need" & TestData.UniqueText())
         Assert.Contains("name=""Employment"" value=""1""", Site.GetPage("/CaseManagement/FamilyServiceNeed/Add?parentId=" & id))
         Dim name = "Acme " & TestData.UniqueText()
-        Dim fields = {"FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name,
+        ' The form posts its blank industry as "0" (FamilyIndustries).
+        Dim fields = {"FamilyID", id.ToString(), "NeedStatusID", need.ToString(), "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", name, "IndustryTypeID", "0",
                       "ContactRowCount", "1", "ContactName1", "Boss Bob", "ContactTypeID1", "1", "PhoneNumber1", "5551112222", "HasSchedule", "1", "EffectiveDate", "01/05/2026",
                       "WeeklyHoursTotal", "40", "RowCount", "1", "Hours1", "8", "StartTime1", "08:00", "StopTime1", "16:00", "Monday1", "true"}
         Assert.Contains("The need status record was successfully created.", Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, fields))
@@ -554,7 +553,6 @@ Public Class FamilyScreenTests
     <InlineData("Employment", "CompanyName", "FamilyEmploymentContacts")>
     <InlineData("School", "Name", "FamilySchoolContact")>
     Public Sub ContactsOfEmploymentAndSchoolAreAddedAndDeleted(kind As String, nameField As String, controller As String)
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim parent = AddEmploymentOrSchool(kind, nameField)
         Dim contact = "Contact " & TestData.UniqueText()
         Site.Post("/CaseManagement/" & controller & "/Create?parentId=" & parent, "Family" & kind & "ID", parent.ToString(), "ContactTypeID", "1", "ContactName", contact, "PhoneNumber", "5550001111")
@@ -737,7 +735,6 @@ Public Class FamilyScreenTests
     ''' employer lookup gives an employer's name.</summary>
     <Fact>
     Public Sub EmploymentPageChangesItsContactsAndValidatesItsSchedules()
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim employment = AddEmploymentOrSchool("Employment", "CompanyName")
         Dim page = "/CaseManagement/FamilyEmployment/Show/" & employment, contacts = "/CaseManagement/FamilyEmploymentContacts/"
         Assert.Contains(contacts & "Add?parentId=" & employment, Site.GetPage(page))
@@ -806,7 +803,6 @@ Public Class FamilyScreenTests
     ''' with no weekly hours is removed by ValidateSchoolSchedule.</summary>
     <Fact>
     Public Sub SchoolPageChangesItsContactsAndScheduleLineDays()
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim school = AddEmploymentOrSchool("School", "Name"), page = "/CaseManagement/FamilySchool/Show/" & school, contacts = "/CaseManagement/FamilySchoolContact/"
         Assert.Contains(contacts & "Add?parentId=" & school, Site.GetPage(page))
         Site.Post(contacts & "Create?parentId=" & school, "FamilySchoolID", school.ToString(), "ContactTypeID", "1", "ContactName", "Dean", "PhoneNumber", "5550001111")
@@ -851,7 +847,6 @@ Public Class FamilyScreenTests
     ''' Edit form shows its parent chosen from the family's parents.</summary>
     <Fact>
     Public Sub TabEditLinksOpenFormsThatSaveTheirRow()
-        Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
         Dim id = AddFamily("Tab" & TestData.UniqueText())
         Dim note = "Note " & TestData.UniqueText()
         Site.Post("/CaseManagement/Family/" & id & "/CaseNotes/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/01/2026", "Notes", note)

@@ -69,8 +69,8 @@ BEGIN
         "UserID", "Void", "Exported", "DirectDepositExport", "PayFamily", "Breakfast", "Lunch", "Snack", "Dinner", "ControlNumber", "WarrantNumber")
     VALUES ('2026-03-05', '2026-03-06', 1, 7001, fam, kid, prog, sch, prov, '2026-02-01', '2026-02-28', pt, rt, ct, 617.28, 2, 1234.56,
         false, 1, false, true, false, 0, false, false, false, false, 'CN__T__', '5001');
-    INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Fee __T__', 'F', false) RETURNING "TransactionTypeID" INTO tt;
-    INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Payment __T__', 'P', true) RETURNING "TransactionTypeID" INTO tt2;
+    INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Fee __T__', '01', false) RETURNING "TransactionTypeID" INTO tt;
+    INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Payment __T__', '02', true) RETURNING "TransactionTypeID" INTO tt2;
     INSERT INTO "tlkpPaymentMethod" ("PaymentMethod", "PaymentMethodCode") VALUES ('Check __T__', 'CHK') RETURNING "PaymentMethodID" INTO pm;
     INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "UserID", "Description", "Void")

@@ -132,9 +132,12 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J100_J101_FamilyFeeAgingAndLedger()
+        ' A payment plan of two installments (sfrmFamily_subPaymentPlan_InvoiceBalance, as the plan screens post it).
+        Sql("SELECT ""sfrmFamily_subPaymentPlan_InvoiceBalance""(" & Fam & ", " & Fam & ", '2026-05-01', '2026-05-01', '', 2, 60, 1)")
         AssertPdf(Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026"), "Fam" & T & ", Pat")
         AssertPdf(Report("/Reports/ARTransactionReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "StartDate", "01/01/2026", "StopDate", "12/31/2026",
-                         "ShowTotalPaymentsByProgram", "true"), "Fee January " & T, "Receipt " & T, "40.0000")
+                         "ShowTotalPaymentsByProgram", "true"), "Kid" & T & ", Kim", "Receipt " & T, "40.0000",
+                  "Payment plan " & Fam & ": payment 2 of 2")
     End Sub
 
     <Fact>

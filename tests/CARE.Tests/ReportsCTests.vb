@@ -104,8 +104,12 @@ Public Class ReportsCTests
 
     <Fact>
     Public Sub J152_J154_FeeReceiptAndRegister()
-        AssertPdf(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
-                         "TransactionStopDate", "12/31/2026"), "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
+        ' A payment plan of two installments (sfrmFamily_subPaymentPlan_InvoiceBalance, as the plan screens post it).
+        Sql("SELECT ""sfrmFamily_subPaymentPlan_InvoiceBalance""(" & Fam & ", " & Fam & ", '2026-05-01', '2026-05-01', '', 2, 60, 1)")
+        Dim receipts = Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
+                         "TransactionStopDate", "12/31/2026")
+        AssertPdf(receipts, "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
+        Assert.DoesNotContain("(PP" & Fam & ")", receipts)
         ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
         AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
                        "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),

@@ -202,6 +202,29 @@ Public Class SetupScreenTests
         Assert.Contains("name=""String_ID"" value=""0.0000_24.0000""", Site.GetPage(Link("EditDetailRate")))
     End Sub
 
+    ''' <summary>J313: a description that a rate book detail uses is refused; one that none uses is deleted, though a
+    ''' detail's own ID is the same number.</summary>
+    <Fact>
+    Public Sub RateBookDetailDescriptionInUseIsRefusedAndAnUnusedOneDeleted()
+        Dim tag = TestData.UniqueText()
+        Dim book = Regex.Match(Site.Post("/Setup/RateBook/Create?parentId=0", "ProviderID", "", "Name", "Book " & tag), "/Setup/RateBook/Edit/(\d+)\?").Groups(1).Value
+        Dim Create = Function(name As String) Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", name & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
+        Dim used = Create("Used "), unused = Create("Unused ")
+        Site.Post("/Setup/RateBook/CreateDetailRate", "RateBookID", book, "RateBookDetailID", "0", "DescriptionID", used, "RateBookDetailDisplay", "1", "Mode", "Add", "NewEffectiveDate", "01/01/2036")
+        AttendanceFeeData.Execute("INSERT INTO ""tblRateBookDetail"" (""RateBookDetailID"", ""RateBookID"", ""RateBookDetailDescriptionID"") VALUES (@p0, @p1, @p2) ON CONFLICT DO NOTHING", CInt(unused), CInt(book), CInt(used))
+        Assert.Contains("The description cannot be deleted.", Site.Post("/Setup/RateBookDetailDescription/Delete/" & used))
+        Assert.Contains("successfully deleted", Site.Post("/Setup/RateBookDetailDescription/Delete/" & unused))
+    End Sub
+
+    ''' <summary>J257: a case number mask keeps the length typed for it.</summary>
+    <Fact>
+    Public Sub CaseNumberMaskKeepsTheTypedLength()
+        Dim length = New Random().Next(100, 1000000).ToString()
+        Site.Post("/Setup/CaseNumberInputMask/Create?parentId=0", "ID", length, "Length", length, "Value", "M" & length)
+        Assert.Contains("<td>M" & length & "</td><td>" & length & "</td>", Site.GetPage("/Setup/CaseNumberInputMask"))
+        Site.Post("/Setup/CaseNumberInputMask/Delete/" & length)
+    End Sub
+
     <Fact>
     Public Sub AVacationAddedFromItsTemplateLandsUnderIt()
         Dim tag = TestData.UniqueText()

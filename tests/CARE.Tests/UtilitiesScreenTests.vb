@@ -302,6 +302,12 @@ Public Class UtilitiesScreenTests
         Dim familyID = NewFamily(Nothing, 1)
         Dim queueID = Sql("INSERT INTO ""tblFENVARIO8501Queue"" (""FamilyID"", ""EffectiveDate"") VALUES (@p0, '2026-12-01') RETURNING ""8501QueueID""", familyID)
         Assert.Contains("SignatureCriteriaForm/" & queueID.ToString(), Site.GetPage("/Utilities/_8501Queue"))
+        ' The signature (an image, as a 9600 report of the same number reads it) is saved under the queue row's ID.
+        Dim png = "data:image/png;base64,iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR4nGNgAAAAAgABSK+kcQAAAABJRU5ErkJggg=="
+        Dim saved = "SELECT count(*) FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0 AND ""Image"" = @p1"
+        Dim before = CLng(Sql(saved, queueID, png))
+        Assert.Contains("Success", Site.Post("/Utilities/_8501Queue/SaveSignature", "ReportID", queueID.ToString(), "Signature", png))
+        Assert.Equal(before + 1, CLng(Sql(saved, queueID, png)))
     End Sub
 
     <Fact>

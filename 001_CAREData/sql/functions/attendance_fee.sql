@@ -415,8 +415,8 @@ $$;
 -- fees), month by month: the rate comes from the family fee schedule (tsysFamilyFee) in force at the month's end for
 -- the family's size and income (its latest tblFamilyIncomeFeeHistory by then; none when that or the family waives
 -- the fee): the full-time fee for 6 or more scheduled hours a day, else the part-time fee, per scheduled day.
--- Posted transactions are tblARLedger rows: fees (transaction type coded F) add to their invoice, receipts
--- (tblCashReceiptResult, posted by spAR_InsertReceipt) and adjustments (code A) change it by their Total.
+-- Posted transactions are tblARLedger rows: fees (transaction type coded 01) add to their invoice, receipts
+-- (tblCashReceiptResult, posted by spAR_InsertReceipt) and adjustments (code 03) change it by their Total.
 ------------------------------------------------------------------------------------------------------------------
 
 -- The transaction type with the given code.
@@ -504,7 +504,7 @@ BEGIN
         -- criPreviouslyBilled 0: only what no posted fee covers yet; 1: only what one does; else all.
         WHERE coalesce("criPreviouslyBilled", 2) NOT IN (0, 1) OR ("criPreviouslyBilled" = 1) = EXISTS (
             SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = c."ChildID" AND l."ProgramID" IS NOT DISTINCT FROM c."ProgramID"
-            AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+            AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('01')
             AND l."StartDate" <= c."StopDate" AND l."StopDate" >= c."StartDate");
     ELSIF "criOption" = 4 THEN
         PERFORM "sfrmFamilyFeeAdjustmentUtility_Clear"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate",
@@ -519,13 +519,13 @@ BEGIN
                coalesce(c."Total", 0), coalesce(c."Total", 0) - l."Total" - coalesce((
                    SELECT sum(a."Total") FROM "tblARLedger" a WHERE a."InvoiceID" = l."InvoiceID" AND a."ChildID" = l."ChildID"
                    AND a."ProgramID" IS NOT DISTINCT FROM l."ProgramID" AND NOT a."Void"
-                   AND a."TransactionTypeID" = "FamilyFee_TransactionType"('A')), 0),
+                   AND a."TransactionTypeID" = "FamilyFee_TransactionType"('03')), 0),
                "criUserID"
         FROM "tblARLedger" l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
         LEFT JOIN "tblProgram" p ON p."ProgramID" = l."ProgramID"
         LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFee_Compute"(l."FamilyID", l."ChildID", NULL, l."ProgramID", NULL, NULL,
                            l."ProviderID", l."StartDate", l."StopDate") x LIMIT 1) c ON true
-        WHERE NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+        WHERE NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('01')
           AND "FamilyFee_Matches"(f, "criFamilyID", "criDivisionID", "criSpecialistID")
           AND (coalesce("criChildID", 0) = 0 OR l."ChildID" = "criChildID")
           AND (coalesce("criProgramID", 0) = 0 OR l."ProgramID" = "criProgramID")
@@ -613,7 +613,7 @@ LANGUAGE sql STABLE AS $$
       AND (EXISTS (SELECT 1 FROM "tblFamilyFeeQueue" q WHERE q."ChildID" = r."ChildID" AND q."ProgramID" IS NOT DISTINCT FROM r."ProgramID"
                    AND q."StartDate" <= r."StopDate" AND q."StopDate" >= r."StartDate")
         OR EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = r."ChildID" AND l."ProgramID" IS NOT DISTINCT FROM r."ProgramID"
-                   AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('F')
+                   AND NOT l."Void" AND l."TransactionTypeID" = "FamilyFee_TransactionType"('01')
                    AND l."StartDate" <= r."StopDate" AND l."StopDate" >= r."StartDate"))
 $$;
 
@@ -712,7 +712,7 @@ BEGIN
                (SELECT s."ScheduleID" FROM "tblSchedule" s WHERE s."ChildID" = m."ChildID" AND s."ProviderID" = m."ProviderID"
                 AND coalesce(s."StartDate", m."StartDate") <= m."StopDate" AND coalesce(s."StopDate", m."StopDate") >= m."StartDate" LIMIT 1),
                m."ProviderID", m."StartDate", m."StopDate", m."PaymentTypeID", m."RateTypeID", m."CareTimeID", m."Rate", m."Units",
-               m."Total", m."Total", coalesce("FamilyFee_TransactionType"('F'), 0), 'Family fee', m."Total",
+               m."Total", m."Total", coalesce("FamilyFee_TransactionType"('01'), 0), 'Family fee', m."Total",
                coalesce("criUserID", nullif(current_setting('care.user_id', true), '')::integer, m."UserID"), false, m."QueueSubmissionDate"
         FROM moved m;
         n := n + 1;
@@ -972,7 +972,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 4, a."StartDate"
 $$;
 
--- Written here because the adjustment post needs it: the user's adjustment lines become adjustments (type A) on
+-- Written here because the adjustment post needs it: the user's adjustment lines become adjustments (type 03) on
 -- the invoices they correct, dated criTransactionDate.
 CREATE OR REPLACE FUNCTION "spAR_InsertAdjustment"("criDivisionID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" integer DEFAULT NULL,
@@ -990,7 +990,7 @@ LANGUAGE sql AS $$
         SELECT localtimestamp, batch."ID", m."InvoiceID", coalesce("criTransactionDate", localtimestamp::date), m."FamilyID", m."ChildID",
                m."ProgramID", m."ScheduleID", m."ProviderID", m."StartDate", m."StopDate", m."RealPaymentTypeID", m."RealRateTypeID",
                m."RealCareTimeID", m."RealRate", m."RealUnits", m."AdjustmentTotal", m."AdjustmentTotal",
-               coalesce("FamilyFee_TransactionType"('A'), 0), 'Family fee adjustment', m."AdjustmentTotal", coalesce(m."UserID", "criUserID", 0), false
+               coalesce("FamilyFee_TransactionType"('03'), 0), 'Family fee adjustment', m."AdjustmentTotal", coalesce(m."UserID", "criUserID", 0), false
         FROM moved m, batch RETURNING 1)
     SELECT count(*)::integer FROM posted
 $$;
@@ -1176,7 +1176,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Written here because cash receipt entry prints its receipts with it: the family's receipts, entered (tblCashReceiptResult)
--- or posted (tblARLedger rows with a reference number other than fees and adjustments), one row per invoice applied
+-- or posted (tblARLedger rows with a reference number other than fees, adjustments and payment plan rows), one row per invoice applied
 -- to, with the family's and the agency's addresses. Criteria left 0 or NULL match everything.
 CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
@@ -1192,7 +1192,7 @@ LANGUAGE sql STABLE AS $$
         UNION ALL
         SELECT l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"
         FROM "tblARLedger" l WHERE l."ReferenceNo" IS NOT NULL AND NOT l."Void"
-          AND l."TransactionTypeID" NOT IN (SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") IN ('F', 'A'))
+          AND l."TransactionTypeID" NOT IN (SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") IN ('01', '03', '04'))
     )
     SELECT r."TransactionDate", r.id, r."AppliedAmount", concat_ws(' ', f."Address1", f."Address2"), a."AgencyName",
            concat_ws(' ', a."Address1", a."Address2"), a."Phone", r."FamilyID", r."ReferenceNo", r."PaymentAmount",

@@ -343,8 +343,8 @@ RETURNS SETOF "tlkpRequiredDocument" LANGUAGE sql STABLE AS $$
 $$;
 
 -- Payment plans. A plan's ledger rows (tblARLedger) carry the reference PP<plan ID>: a credit that closes each
--- invoice the plan takes over, and one new invoice per payment. The transaction type is the one coded PP where the
--- agency set it up (0 otherwise).
+-- invoice the plan takes over, and one new invoice per payment. The transaction type is the one coded 04 (seed.sql; 0 where
+-- none is).
 CREATE OR REPLACE FUNCTION "sfrmFamily_subPaymentPlan_InvoiceBalance"("criPaymentPlanID" integer DEFAULT NULL,
     "criFamilyID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criCreationDate" timestamp DEFAULT NULL,
     "criInvoiceIDList" text DEFAULT NULL, "criNumberOfPayments" integer DEFAULT NULL, "criTotalAmount" numeric DEFAULT NULL,
@@ -352,7 +352,7 @@ CREATE OR REPLACE FUNCTION "sfrmFamily_subPaymentPlan_InvoiceBalance"("criPaymen
 RETURNS integer LANGUAGE plpgsql AS $$
 DECLARE
     ref text := 'PP' || "criPaymentPlanID";
-    ttype integer := coalesce((SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE t."TransactionTypeCode" = 'PP' LIMIT 1), 0);
+    ttype integer := coalesce((SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE t."TransactionTypeCode" = '04' LIMIT 1), 0);
     payments integer := greatest(coalesce("criNumberOfPayments", 1), 1);
     each numeric := round(coalesce("criTotalAmount", 0) / greatest(coalesce("criNumberOfPayments", 1), 1), 2);
     i integer;

@@ -450,12 +450,12 @@ LANGUAGE sql STABLE AS $$
         FROM l JOIN fam f ON f."FamilyID" = l."FamilyID"
         WHERE l."InvoiceDate" >= "criStartDate" AND l."InvoiceDate" < "criStopDate" + interval '1 day')
     SELECT x.inv, to_char(x.d, 'MM/DD/YYYY'), x.descr,
-           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> 'A' THEN x.amt ELSE 0 END,
-           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> 'A' THEN -x.amt ELSE 0 END,
+           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> '03' THEN x.amt ELSE 0 END,
+           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> '03' THEN -x.amt ELSE 0 END,
            x.amt,
-           CASE WHEN x.code = 'A' THEN x.amt ELSE 0 END, x.d,
-           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> 'A' THEN -x.amt ELSE 0 END,
-           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> 'A' THEN x.amt ELSE 0 END,
+           CASE WHEN x.code = '03' THEN x.amt ELSE 0 END, x.d,
+           CASE WHEN x.ord > 0 AND x.amt < 0 AND coalesce(x.code, '') <> '03' THEN -x.amt ELSE 0 END,
+           CASE WHEN x.ord > 0 AND x.amt > 0 AND coalesce(x.code, '') <> '03' THEN x.amt ELSE 0 END,
            f."FamilyID", concat_ws(', ', f."Address1", f."Address2"), f.spn, p."ProviderName", concat_ws(', ', p."Address1", p."Address2"), p."Phone",
            p."TaxID", f."PrimaryFirstName" || ' ' || f."PrimaryLastName", f."PrimaryLastName", f."PrimaryFirstName", x.code, x.ttid,
            "criStartDate", "criStopDate", f."City", f."State", f."ZipCode", p."City", p."State", p."ZipCode"

@@ -679,7 +679,7 @@ LANGUAGE sql STABLE AS $$
         SELECT l."FamilyID", l."ChildID", l."ProgramID", extract(month FROM l."StartDate")::int m, 1 kind, l."Total" amt, 0::numeric waived
         FROM "tblARLedger" l, fy
         WHERE NOT coalesce(l."Void", false) AND l."PaymentMethodID" IS NULL AND l."StartDate" >= fy.s AND l."StartDate" < fy.s + interval '1 year'
-          AND (l."TransactionTypeID" IS DISTINCT FROM "FamilyFee_TransactionType"('A') OR coalesce("criIncludeAdjustment", false))
+          AND (l."TransactionTypeID" IS DISTINCT FROM "FamilyFee_TransactionType"('03') OR coalesce("criIncludeAdjustment", false))
         UNION ALL
         SELECT r."FamilyID", r."ChildID", r."ProgramID", extract(month FROM r."StartDate")::int, 2, r."Total", coalesce(r."WaivedTotal", 0)
         FROM "tblFamilyFeeProjectionResult" r, fy WHERE r."StartDate" >= fy.s AND r."StartDate" < fy.s + interval '1 year'

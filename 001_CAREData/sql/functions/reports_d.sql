@@ -188,7 +188,7 @@ LANGUAGE sql STABLE AS $$
     SELECT f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."PrimarySSN", count(DISTINCT l."ChildID"), sum(l."Total"),
            trim(to_char(l.m, 'Month')) || ' ' || extract(year FROM l.m),
            (SELECT coalesce(sum(a."Total"), 0) FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
-            WHERE a."FamilyID" = l."FamilyID" AND a."ProgramID" = l."ProgramID" AND t."TransactionTypeCode" = 'F' AND NOT a."Void"
+            WHERE a."FamilyID" = l."FamilyID" AND a."ProgramID" = l."ProgramID" AND t."TransactionTypeCode" = '01' AND NOT a."Void"
               AND date_trunc('month', a."StartDate") = l.m),
            l."ProgramID", pr."ProgramName", "criLedgerStartDate", "criLedgerStopDate",
            (SELECT count(DISTINCT y."FamilyID") FROM l y WHERE y."ProgramID" = l."ProgramID"),
@@ -1146,14 +1146,14 @@ $$;
 -- The vouchered payments (tblAPLedger, not void) that the payment invoice / voucher criteria select: voucher dates,
 -- service dates, the family's specialist, method of payment (1 check, 2 direct deposit), division, provider types (a
 -- comma list), provider, program group, program and user; each with the family fee charged for its child's month
--- of care (A/R fees, transaction code F), the care category of its provider (ProviderCategory 1 center based,
+-- of care (A/R fees, transaction code 01), the care category of its provider (ProviderCategory 1 center based,
 -- 2 family child care, else exempt) and its technician.
 CREATE OR REPLACE FUNCTION "rptdVouchers"(s timestamp, e timestamp, ss timestamp, se timestamp, spec double precision, method double precision,
     div double precision, types text, prov double precision, pg double precision, prog double precision, usr double precision)
 RETURNS TABLE (l "tblAPLedger", "Fee" numeric, "Category" text, "Technician" text, "MethodOfPayment" text, "SpecialistID" integer)
 LANGUAGE sql STABLE AS $$
     SELECT l, round(coalesce((SELECT sum(a."Total") FROM "tblARLedger" a JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = a."TransactionTypeID"
-                        WHERE t."TransactionTypeCode" = 'F' AND NOT a."Void" AND a."ChildID" = l."ChildID" AND a."ProgramID" = l."ProgramID"
+                        WHERE t."TransactionTypeCode" = '01' AND NOT a."Void" AND a."ChildID" = l."ChildID" AND a."ProgramID" = l."ProgramID"
                           AND date_trunc('month', a."StartDate") = date_trunc('month', l."StartDate")), 0)
                  / count(*) OVER (PARTITION BY l."ChildID", l."ProgramID", date_trunc('month', l."StartDate")), 4),
            CASE p."ProviderCategory" WHEN 1 THEN 'CenterBased' WHEN 2 THEN 'FamilyCare' ELSE 'Exempt' END,
