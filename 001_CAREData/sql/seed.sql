@@ -640,10 +640,11 @@ INSERT INTO "tlkpNOAType" ("NOATypeID", "NOAType") VALUES (6, 'Family Letter') O
 SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max("NOATypeID") FROM "tlkpNOAType"));
 -- data (issue 32, case 3): communication type 1, which every child emergency contact takes (ChildEmergencyContactRepository);
 -- the family fee ledger's transaction types by the codes the code names: 01 the family fee (CashReceiptEntryController,
--- ARTransactionReport), 02 a payment (offered on cash receipt entry), 03 a fee adjustment, 04 a payment plan's rows.
+-- ARTransactionReport), 02 a payment (offered on cash receipt entry, whose new receipt takes type 2: CashReceiptEntryController
+-- RequeryTransaction), 03 a fee adjustment, 04 a payment plan's rows.
 INSERT INTO "tlkpCommunicationType" ("CommTypeID", "CommType", "CommTypeCode") VALUES (1, 'Phone', '01') ON CONFLICT DO NOTHING;
-SELECT setval(pg_get_serial_sequence('"tlkpCommunicationType"', 'CommTypeID'), (SELECT max("CommTypeID") FROM "tlkpCommunicationType"));
-INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry")
-    SELECT v.n, v.c, v.r FROM (VALUES ('Family Fee', '01', false), ('Payment', '02', true), ('Adjustment', '03', false),
-                                      ('Payment Plan', '04', false)) v(n, c, r)
-    WHERE NOT EXISTS (SELECT 1 FROM "tlkpTransactionType" t WHERE t."TransactionTypeCode" = v.c);
+INSERT INTO "tlkpTransactionType" ("TransactionTypeID", "TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES
+    (1, 'Family Fee', '01', false), (2, 'Payment', '02', true), (3, 'Adjustment', '03', false), (4, 'Payment Plan', '04', false)
+    ON CONFLICT DO NOTHING;
+SELECT setval(pg_get_serial_sequence('"tlkpCommunicationType"', 'CommTypeID'), (SELECT max("CommTypeID") FROM "tlkpCommunicationType")),
+       setval(pg_get_serial_sequence('"tlkpTransactionType"', 'TransactionTypeID'), (SELECT max("TransactionTypeID") FROM "tlkpTransactionType"));

@@ -10,6 +10,7 @@ DECLARE
     fam int := "spGetNextID"('FamilyID');
     kid int := "spGetNextID"('ChildID');
     sch int := "spGetNextID"('ScheduleID');
+    inv int := "spGetNextID"('InvoiceID');
     prog int; cls int; spec int; rmr int; rt int; ct int; ali int; ala int; att int; att2 int; abt int; tt int; tt2 int; pm int; pt int; ar int; ts int; tss int;
 BEGIN
     -- Provider, family, child and schedule keys come from counters, identities and the highest key alike (the screens
@@ -75,13 +76,13 @@ BEGIN
     INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "UserID", "Description", "Void")
     VALUES ('2026-01-01', 1, 0, '2026-01-01', fam, kid, prog, prov, '2026-01-01', '2026-01-31', 150, tt, 1, 'Fee January __T__', false) RETURNING "LedgerID" INTO ar;
-    UPDATE "tblARLedger" SET "InvoiceID" = 9000 + ar WHERE "LedgerID" = ar;
+    UPDATE "tblARLedger" SET "InvoiceID" = inv WHERE "LedgerID" = ar;
     INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "PaymentMethodID", "ReferenceNo", "Description", "UserID", "Void")
-    VALUES ('2026-02-10', 1, 9000 + ar, '2026-02-10', fam, kid, prog, prov, '2026-01-01', '2026-01-31', -40, tt2, pm, 'R__T__', 'Receipt __T__', 1, false);
+    VALUES ('2026-02-10', 1, inv, '2026-02-10', fam, kid, prog, prov, '2026-01-01', '2026-01-31', -40, tt2, pm, 'R__T__', 'Receipt __T__', 1, false);
     INSERT INTO "tblCashReceiptResult" ("InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
-    VALUES (9000 + ar, fam, prog, prov, '2026-02-10', tt2, pm,
+    VALUES (inv, fam, prog, prov, '2026-02-10', tt2, pm,
         'R__T__', 'Receipt __T__', 40, 40, 1, now());
     INSERT INTO "tlkpTimeSheetStatus" ("TimeSheetStatus", "TimeSheetStatusCode", "TimeSheetStatusInactive")
     VALUES ('Received __T__', 'R', false) RETURNING "TimeSheetStatusID" INTO tss;

@@ -223,7 +223,7 @@ Public Class ReportsATests
     <Fact>
     Public Sub J118_CashReceiptRegister()
         Dim file = Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1")
-        AssertPdf(file, "Pat Fam" & T, "Invoice " & (9000 + Sql("SELECT min(""LedgerID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam)) & " Receipt " & T)
+        AssertPdf(file, "Pat Fam" & T, "Invoice " & Sql("SELECT min(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam) & " Receipt " & T)
         ' The receipt's amount box: the 40 it applied, beside its date.
         Assert.Matches("\(40\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", file)
         Assert.Equal("True", Report("/Reports/CashReceiptRegisterReport/HasData", "DivisionID", "0"))

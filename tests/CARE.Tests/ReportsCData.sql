@@ -20,6 +20,8 @@ DECLARE
     pt int := (SELECT coalesce(max("PaymentTypeID"), 0) + 1 FROM "tlkpPaymentType");
     ap int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblAPLedger");
     ar int := (SELECT coalesce(max("LedgerID"), 0) + 1 FROM "tblARLedger");
+    inv int := "spGetNextID"('InvoiceID');
+    inv2 int := "spGetNextID"('InvoiceID');
     att int := (SELECT coalesce(max("AttendanceID"), 0) + 1 FROM "tblAttendance");
     -- One absence type serves every test (its key is a byte).
     abt int := (SELECT min("AbsenceTypeID") FROM "tlkpAbsenceType" WHERE "AbsenceType" = 'Ill (reports-c)');
@@ -96,20 +98,20 @@ BEGIN
         false, 1, false, true, '2026-03-10', '2026-04-15', false, 0, false, false, false, false, 'CN__T__');
     INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
-    VALUES (ar, '2026-02-01', 1, 700000 + ar, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false),
-           (ar + 1, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee again __T__', 1, false),
-           (ar + 2, '2026-03-01', 1, 700001 + ar, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 0, 'Fee March __T__', 1, false);
+    VALUES (ar, '2026-02-01', 1, inv, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false),
+           (ar + 1, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee again __T__', 1, false),
+           (ar + 2, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 0, 'Fee March __T__', 1, false);
     INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Receipt __T__', 'R', true)
     RETURNING "TransactionTypeID" INTO tt;
     INSERT INTO "tblCashReceiptResult" ("CashReceiptID", "InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
-    SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, 700000 + ar, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
+    SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, inv, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
         tt, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
     FROM generate_series(1, 2) i;
     INSERT INTO "tblFamilyPaymentPlanQueue" ("PaymentPlanQueueID", "FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount",
         "NumberOfPayments", "Void", "InvoiceIDs", "EntryDate")
     VALUES ((SELECT coalesce(max("PaymentPlanQueueID"), 0) + 1 FROM "tblFamilyPaymentPlanQueue"), fam, '2026-04-01', '2026-04-01', 'Plan __T__', 225.5,
-        3, false, (700000 + ar) || ',' || (700001 + ar), now());
+        3, false, (inv) || ',' || (inv2), now());
     INSERT INTO "tlkpIntakeTransactionType" ("IntakeTransactionTypeID", "IntakeTransactionType", "IntakeTransactionTypeCode")
     VALUES ((SELECT coalesce(max("IntakeTransactionTypeID"), 0) + 1 FROM "tlkpIntakeTransactionType"), 'Intake __T__', 'I');
     IF NOT EXISTS (SELECT 1 FROM "tlkpFoodProgramEligibility" WHERE "FamilySize" = 13) THEN

@@ -64,7 +64,7 @@ BEGIN
     FROM "tblAPLedger" WHERE "ProviderID" = prov;
     INSERT INTO "tblARLedger" ("LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
-    SELECT '2026-03-01', 1, 9500, '2026-03-01', l."FamilyID", l."ChildID", l."ProgramID", prov, '2026-03-01', '2026-03-31', 50,
+    SELECT '2026-03-01', 1, "spGetNextID"('InvoiceID'), '2026-03-01', l."FamilyID", l."ChildID", l."ProgramID", prov, '2026-03-01', '2026-03-31', 50,
            (SELECT "TransactionTypeID" FROM "tlkpTransactionType" WHERE "TransactionType" = 'Fee __T__'), 'Fee March __T__', 1, false
     FROM "tblAPLedger" l WHERE l."ProviderID" = prov AND l."VoucherID" = 7002;
     INSERT INTO "tblProviderPaymentQueue" ("QueueSubmissionDate", "ControlNumber", "UserID", "FamilyID", "ChildID", "ProgramID", "ScheduleID",

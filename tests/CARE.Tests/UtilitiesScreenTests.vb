@@ -308,6 +308,8 @@ Public Class UtilitiesScreenTests
         Dim before = CLng(Sql(saved, queueID, png))
         Assert.Contains("Success", Site.Post("/Utilities/_8501Queue/SaveSignature", "ReportID", queueID.ToString(), "Signature", png))
         Assert.Equal(before + 1, CLng(Sql(saved, queueID, png)))
+        ' Taken out again: a 9600 application of the same number would show it as its own signature.
+        Sql("DELETE FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0 AND ""Image"" = @p1", queueID, png)
     End Sub
 
     <Fact>
