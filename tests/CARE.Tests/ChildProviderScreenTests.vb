@@ -278,7 +278,7 @@ Public Class ChildProviderScreenTests
         For Each lookup In {({"{nr}", "INSERT INTO ""tlkpNoCareReason"" (""NoCareReason"") VALUES ('Reason') RETURNING ""NoCareReasonID"""}),
                             ({"{cs}", "INSERT INTO ""tlkpChildStatus"" (""ChildStatus"", ""ChildStatusRedFlag"", ""ChildStatusInactive"") VALUES ('Status', false, false) RETURNING ""ChildStatusID"""}),
                             ({"{ps}", "INSERT INTO ""tlkpProviderStatus"" (""ProviderStatus"", ""ProviderStatusRedFlag"", ""ProviderStatusInactive"") VALUES ('Status', false, false) RETURNING ""ProviderStatusID"""}),
-                            ({"{ct}", "INSERT INTO ""tlkpCommunicationType"" (""CommType"") VALUES ('Phone') RETURNING ""CommTypeID"""}),
+                            ({"{ct}", "SELECT min(""CommTypeID"") FROM ""tlkpCommunicationType"""}),
                             ({"{care}", "SELECT min(""CareTimeID"") FROM ""tlkpCareTime"""}), ({"{pay}", "SELECT min(""PaymentTypeID"") FROM ""tlkpPaymentType"""}),
                             ({"{rate}", "SELECT min(""RateTypeID"") FROM ""tlkpRateType"""})}
             If fields.Contains(lookup(0)) Then fields = fields.Replace(lookup(0), AttendanceFeeData.Scalar(lookup(1)).ToString())
