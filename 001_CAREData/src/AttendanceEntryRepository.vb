@@ -408,7 +408,7 @@ Public Class AttendanceEntryRepository
 
         If ValidateDivision(childID, providerID, startDate, stopDate, 0, "Schedule") Then
             Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_DefaultAttendance", procedureParameters) <> 0
+            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_DefaultAttendance", procedureParameters) = 0
 
         Else
             Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
@@ -425,7 +425,7 @@ Public Class AttendanceEntryRepository
 
         If ValidateDivision(Nothing, ProviderID, StartDate, StopDate, ClassroomID, "Schedule") Then
             Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryBulk_DefaultAttendance", procedureParameters) <> 0
+            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryBulk_DefaultAttendance", procedureParameters) = 0
         Else
             Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
         End If
@@ -441,7 +441,7 @@ Public Class AttendanceEntryRepository
 
         If ValidateDivision(childID, providerID, attendanceDate, attendanceDate, classroomID, "Schedule") Then
             Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryDaily_DefaultAttendance", procedureParameters) <> 0
+            Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryDaily_DefaultAttendance", procedureParameters) = 0
         Else
             Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
         End If
@@ -539,7 +539,7 @@ Public Class AttendanceEntryRepository
 
                     If ValidateDivision(ChildID, ProviderID, AttendanceDate, AttendanceDate, ClassroomID, "Attendance") Then
                         Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-                        Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryDaily_SubmitAttendance", procedureParameters.ToArray) <> 0
+                        Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntryDaily_SubmitAttendance", procedureParameters.ToArray) = 0
                     Else
                         Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
                     End If
@@ -570,7 +570,7 @@ Public Class AttendanceEntryRepository
                     procedureParameters.Add(New SqlClient.SqlParameter("@criUserID", UserID))
                     If ValidateDivision(childID, providerID, startDate, stopDate, classroomID, "Attendance") Then
                         Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-                        Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_SubmitAttendance", procedureParameters.ToArray) <> 0
+                        Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_SubmitAttendance", procedureParameters.ToArray) = 0
                     Else
                         Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
                     End If

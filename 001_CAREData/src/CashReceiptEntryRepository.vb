@@ -429,7 +429,7 @@ Public Class CashReceiptEntryRepository
             params(1) = New SqlParameter("@criReferenceNumber", ReferenceNumber)
             params(2) = New SqlParameter("@criPaymentAmount", PaymentAmount)
             Dim databaseUtilities As New DatabaseUtilities(Entities.Connection)
-            Return databaseUtilities.ExecuteProcedure("sfrmCashReceiptEntry_ClearExistingTransaction", params)
+            Return databaseUtilities.ExecuteProcedure("sfrmCashReceiptEntry_ClearExistingTransaction", params) = 0
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If

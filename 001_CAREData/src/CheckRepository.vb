@@ -143,7 +143,7 @@ Public Class CheckRepository
         Dim paramList As New List(Of SqlParameter)
         paramList.Add(New SqlParameter("@criGarnishingUserID", CAREDataRepository.UserID))
         Dim dbUtilities As New DatabaseUtilities(Entities.Connection)
-        Return dbUtilities.ExecuteProcedure("sinsAPLedger_ProviderGarnishment", paramList.ToArray)
+        Return dbUtilities.ExecuteProcedure("sinsAPLedger_ProviderGarnishment", paramList.ToArray) = 0
     End Function
 
     Public Function DirectDepositExport(paramList As List(Of SqlParameter)) As List(Of String)

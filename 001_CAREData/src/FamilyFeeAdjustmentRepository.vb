@@ -270,7 +270,7 @@ Public Class FamilyFeeAdjustmentRepository
 
         Dim DBUtil As New DatabaseUtilities(Entities.Connection)
 
-        Return DBUtil.ExecuteProcedure("sfrmFamilyFeeAdjustmentUtility_Clear", Parmlist.ToArray)
+        Return DBUtil.ExecuteProcedure("sfrmFamilyFeeAdjustmentUtility_Clear", Parmlist.ToArray) = 0
     End Function
 
     Public Function Post(divisionID As Integer,
@@ -302,7 +302,7 @@ Public Class FamilyFeeAdjustmentRepository
         Dim DBUtil As New DatabaseUtilities(Entities.Connection)
 
         ' Post passes @criTransactionDate in addition to the shared criteria.
-        Return DBUtil.ExecuteProcedure("spAR_InsertAdjustment", Parmlist.ToArray)
+        Return DBUtil.ExecuteProcedure("spAR_InsertAdjustment", Parmlist.ToArray) = 0
     End Function
 
     Public Function FamilyName(familyID As Integer?) As String

@@ -402,7 +402,7 @@ Public Class FamilyFeeEntryRepository
                 Params.Add(New SqlClient.SqlParameter("@criPreviouslyBilled", previouslyBilled))
 
                 Dim db As New DatabaseUtilities(DirectCast(Entities.Connection, System.Data.Entity.Core.EntityClient.EntityConnection))
-                Return db.ExecuteProcedure("sfrmFamilyFeeEntry_Clear", Params.ToArray)
+                Return db.ExecuteProcedure("sfrmFamilyFeeEntry_Clear", Params.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for families outside of your division.")
             End If
@@ -469,7 +469,7 @@ Public Class FamilyFeeEntryRepository
                 Params.Add(New SqlClient.SqlParameter("@criPreviouslyBilled", previouslyBilled))
 
                 Dim db As New DatabaseUtilities(DirectCast(Entities.Connection, System.Data.Entity.Core.EntityClient.EntityConnection))
-                Return db.ExecuteProcedure("spAR_InsertFee", Params.ToArray)
+                Return db.ExecuteProcedure("spAR_InsertFee", Params.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
             End If

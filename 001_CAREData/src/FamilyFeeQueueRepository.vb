@@ -303,9 +303,7 @@ Public Class FamilyFeeQueueRepository
 
                 Dim databaseUtils As New DatabaseUtilities(CType(Entities.Connection, EntityConnection))
                 Dim result As Integer = databaseUtils.ExecuteProcedure("sdelFamilyFeeQueue", dbParameters.ToArray)
-                ' The Integer converts to the Boolean return type: any nonzero value gives True
-                ' and 0 gives False.
-                Return result
+                Return result = 0
 
             Else
 
@@ -347,7 +345,7 @@ Public Class FamilyFeeQueueRepository
 
                 Dim databaseUtils As New DatabaseUtilities(CType(Entities.Connection, EntityConnection))
                 Dim result As Integer = databaseUtils.ExecuteProcedure("spAR_InsertLedger", dbParameters.ToArray)
-                Return result
+                Return result = 0
 
             Else
 

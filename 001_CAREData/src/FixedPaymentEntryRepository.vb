@@ -157,9 +157,7 @@ Public Class FixedPaymentEntryRepository
                         ProcedureParams(4) = New SqlParameter("@criStopDate", stopDate)
                         ProcedureParams(5) = New SqlParameter("@criDebug", 0)
                         Dim DatabaseUtils As New DatabaseUtilities(CType(Entities.Connection, System.Data.Entity.Core.EntityClient.EntityConnection))
-                        ' The procedure's scalar result is converted with CBool, so any nonzero
-                        ' value counts as success.
-                        Return CBool(DatabaseUtils.ExecuteProcedure("spCalc_FixedPayments", ProcedureParams))
+                        Return DatabaseUtils.ExecuteProcedure("spCalc_FixedPayments", ProcedureParams) = 0
                     Else
 						Throw New CAREData.ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
 					End If

@@ -228,7 +228,7 @@ Public Class ProviderPaymentEntryRepository
 
                 'Execute stored procedure
                 Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-                Return dbUtilities.ExecuteProcedure("spCalc", sqlparams)
+                Return dbUtilities.ExecuteProcedure("spCalc", sqlparams) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
             End If
@@ -318,7 +318,7 @@ Public Class ProviderPaymentEntryRepository
         sqlparams(3) = New SqlParameter("@criStopDate", StopDate)
 
         Dim dbUtilities As New DatabaseUtilities(Entities.Connection)
-        Return dbUtilities.ExecuteProcedure("sfrmTimeSheetEntry_ClearAttendance", sqlparams)
+        Return dbUtilities.ExecuteProcedure("sfrmTimeSheetEntry_ClearAttendance", sqlparams) = 0
 
     End Function
 
@@ -1161,7 +1161,7 @@ Public Class ProviderPaymentEntryRepository
 
                 'Execute stored procedure
                 Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-                Return dbUtilities.ExecuteProcedure("spCalc", False, 5600, sqlparams)
+                Return dbUtilities.ExecuteProcedure("spCalc", False, 5600, sqlparams) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
             End If

@@ -522,7 +522,7 @@ Public Class ProviderPaymentHistoryRepository
             paramList.Add(New SqlParameter("@criGarnishingUserID", Me.CAREDataRepository.UserID))
 
             Dim db As New DatabaseUtilities(Entities.Connection)
-            Return db.ExecuteProcedure("sinsAPLedger_ProviderGarnishment", paramList.ToArray) <> 0
+            Return db.ExecuteProcedure("sinsAPLedger_ProviderGarnishment", paramList.ToArray) = 0
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If

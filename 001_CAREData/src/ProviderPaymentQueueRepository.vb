@@ -107,7 +107,7 @@ Public Class ProviderPaymentQueueRepository
                     parameters.Add(New SqlClient.SqlParameter("@criID", ID))
 
                     Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                    Return DatabaseUtilities.ExecuteProcedure("sdelProviderPaymentQueue", parameters.ToArray)
+                    Return DatabaseUtilities.ExecuteProcedure("sdelProviderPaymentQueue", parameters.ToArray) = 0
                 Else
                     Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for families outside of your division.")
                 End If
@@ -134,7 +134,7 @@ Public Class ProviderPaymentQueueRepository
                 parameters.Add(New SqlClient.SqlParameter("@criDeleteUserID", UserID))
 
                 Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                Return DatabaseUtilities.ExecuteProcedure("sdelProviderPaymentQueue_Selected", parameters.ToArray)
+                Return DatabaseUtilities.ExecuteProcedure("sdelProviderPaymentQueue_Selected", parameters.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for families outside of your division.")
             End If
@@ -372,7 +372,7 @@ Public Class ProviderPaymentQueueRepository
                 parameters.Add(New SqlClient.SqlParameter("@criUserID", userID))
 
                 Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_Hold", parameters.ToArray)
+                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_Hold", parameters.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
             End If
@@ -394,7 +394,7 @@ Public Class ProviderPaymentQueueRepository
                 parameters.Add(New SqlClient.SqlParameter("@criHold", hold))
 
                 Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_HoldSelected", parameters.ToArray)
+                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_HoldSelected", parameters.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
             End If
@@ -440,7 +440,7 @@ Public Class ProviderPaymentQueueRepository
                 parameters.Add(New SqlClient.SqlParameter("@criHold", hold))
 
                 Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_HoldAll", parameters.ToArray)
+                Return DatabaseUtilities.ExecuteProcedure("sfrmProviderPaymentQueue_HoldAll", parameters.ToArray) = 0
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
             End If

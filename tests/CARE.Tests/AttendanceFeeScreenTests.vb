@@ -67,11 +67,11 @@ Public Class AttendanceFeeScreenTests
     Public Sub J076_MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
         Dim d As New AttendanceFeeData
         Assert.Contains("name=""StartDate""", Site.GetPage("/AttendanceTracking/AttendanceEntry/Index?AttendanceView=1"))
-        Assert.Contains("""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
+        Assert.Contains("""result"":true,""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
         Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
         Assert.Equal(31, Regex.Matches(grid, "class=""day""").Count)
         Assert.Equal(21, Regex.Matches(grid, "name=""TimeIn_").Count)
-        Assert.Contains("""success"":""False""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
+        Assert.Contains("""success"":""True""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
         Assert.Equal(105D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendance"" WHERE ""ChildID"" = @p0", d.ChildID))
 
@@ -161,19 +161,26 @@ Public Class AttendanceFeeScreenTests
         Dim fields = FormFields(edit)
         fields(Array.IndexOf(fields, "Total") + 1) = "90.00"
         Assert.Equal("90.00", Value(Site.Post("/FamilyFee/FamilyFeeEntry/Update", fields), "total"))
-        Site.Post("/FamilyFee/FamilyFeeEntry/Submit", criteria)
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeEntry/Submit", criteria))
         Assert.Equal(90D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
         Site.Post("/FamilyFee/FamilyFeeEntry/Calculate", criteria)
         Assert.Contains("""duplicate"":true", Site.Post("/FamilyFee/FamilyFeeEntry/CheckDuplicate", criteria))
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Clear"), criteria))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
     End Sub
 
     <Fact>
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
-        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
-                                  d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
+        Dim queue = Sub() AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
+                                                    d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        queue()
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Delete the filtered set"), filter))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        queue()
         Assert.Equal("84.00", Value(Site.GetPage($"/FamilyFee/FamilyFeeQueue/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025"), "grandtotal"))
-        Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), "DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025")
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), filter))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(84D, d.Balance())
         Assert.Equal(New Date(2025, 4, 1), CDate(AttendanceFeeData.Scalar("SELECT ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
@@ -212,7 +219,10 @@ Public Class AttendanceFeeScreenTests
         Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Calculate"), criteria))
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
-        Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria)
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Clear"), criteria))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeAdjustmentResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria)
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria))
         Assert.Equal(189D, d.Balance())
     End Sub
 
