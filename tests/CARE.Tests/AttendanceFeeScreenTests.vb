@@ -92,7 +92,7 @@ Public Class AttendanceFeeScreenTests
         AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""ClassroomID"" = @p0 WHERE ""ScheduleID"" = @p1", CInt(classroom), d.ScheduleID)
         For Each week In {({"", "03/03/2025", "03/07/2025"}), ({classroom, "03/10/2025", "03/14/2025"})}
             Dim criteria As String() = {"ProviderID", d.ProviderID, "ClassroomID", week(0), "StartDate", week(1), "StopDate", week(2), "AttView", "4"}
-            Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
+            Assert.Contains("""result"":true", Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria))
             Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
             Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
             Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value

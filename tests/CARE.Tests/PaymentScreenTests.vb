@@ -30,7 +30,9 @@ Public Class PaymentScreenTests
         Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
         Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))
         Dim entry = $"View=1&ChildID={c.Child}&ProviderID={c.Provider}&ProviderID_filter={c.Provider}&{October}"
-        Assert.Contains("""isValidRights"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=2"))
+        Dim calculated = Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=2")
+        Assert.Contains("""result"":true", calculated)
+        Assert.Contains("""isValidRights"":1", calculated)
         ' Three days of care (19 hours: full time) at the RMR (45, not the schedule's 50) less the co-payment of 5 a day.
         Dim detail = Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&{dates}")
         Assert.Contains("<td class=""rate"">45.00</td><td class=""units"">3.0000</td><td class=""total"">120.00</td>", detail)
@@ -48,7 +50,7 @@ Public Class PaymentScreenTests
         Dim c = PaymentCase.Create()
         Assert.Contains("Fixed Payment Entry", Site.GetPage(Area & "FixedPaymentEntry"))
         Dim entry = $"ProviderID={c.Provider}&ChildID={c.Child}&StartDate=10/1/2026&StopDate=11/30/2026"
-        Site.Post(Area & "FixedPaymentEntry/CalculatePayment", "ProviderID", c.Provider, "ChildID", c.Child, "StartDate", "10/1/2026", "StopDate", "11/30/2026")
+        Assert.Contains("""result"":true", Site.Post(Area & "FixedPaymentEntry/CalculatePayment", "ProviderID", c.Provider, "ChildID", c.Child, "StartDate", "10/1/2026", "StopDate", "11/30/2026"))
         Assert.Contains("<td class=""total"">200.00</td>", Site.GetPage(Area & "FixedPaymentEntry/ShowDetail?" & entry))
         Assert.Contains("""duplicatePymnt"":0", Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/CheckDuplicatePayment", entry))
 
@@ -73,8 +75,8 @@ Public Class PaymentScreenTests
             Assert.Contains("<span id=""Total"">1,080.00</span>", detail)
 
             ' Hold the fixed payment; the queue shows it held, and posting takes the rest.
-            Site.Post(Area & "ProviderPaymentQueue/Hold", "providerID", c.Provider, "childID", c.Child, "programID", c.Program,
-                      "startDate", "10/1/2026", "stopDate", "11/30/2026", "userID", "1")
+            Assert.Contains("""result"":true", Site.Post(Area & "ProviderPaymentQueue/Hold", "providerID", c.Provider, "childID", c.Child, "programID", c.Program,
+                      "startDate", "10/1/2026", "stopDate", "11/30/2026", "userID", "1"))
             Assert.Contains("<span id=""TotalOnHold"">200.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
             Site.Post(Area & "ProviderPaymentQueue/Post", "divisionID", "0", "childID", c.Child, "payFamily", "2", "onHold", "2", "fixedPayments", "2",
                       "methodOfPayment", "0", "voucherDate", "12/1/2026")
@@ -265,8 +267,11 @@ Public Class PaymentRuleTests
         ' 10 percent of the voucher (1,080) is 108, but only 50 is owed.
         PaymentCase.Scalar($"INSERT INTO ""tblProviderGarnishment"" (""ProviderID"", ""GarnishmentType"", ""GarnishmentRate"", ""GarnishmentTotal"", ""StartDate"", ""StopDate"", ""PayTo"")
             VALUES ({c.Provider}, 1, 10, 50, '2026-01-01', '2026-12-31', {payee.Provider})")
-        PaymentCase.Scalar("SELECT ""sinsAPLedger_ProviderGarnishment""(1)")
-        PaymentCase.Scalar("SELECT ""sinsAPLedger_ProviderGarnishment""(1)")
+        Using db As New CAREEntities
+            ' Posting from the voucher history and from the check register, each answering that it posted.
+            Assert.True(New ProviderPaymentHistoryRepository(db, "admin").PostGarnishment())
+            Assert.True(New CheckRepository(db, "admin").PostGarnishment())
+        End Using
         Dim garnished = $"SELECT sum(""Total"") FROM ""tblAPLedger"" WHERE ""ProviderGarnishmentID"" = (SELECT max(""ProviderGarnishmentID"") FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {c.Provider})"
         Assert.Equal(-50D, CDec(PaymentCase.Scalar(garnished & $" AND ""ProviderID"" = {c.Provider} AND ""VoucherID"" = {c.Voucher}")))
         Assert.Equal(50D, CDec(PaymentCase.Scalar(garnished & $" AND ""ProviderID"" = {payee.Provider} AND ""BatchID"" = {c.Batch}")))
