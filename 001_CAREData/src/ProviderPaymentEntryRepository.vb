@@ -311,7 +311,7 @@ Public Class ProviderPaymentEntryRepository
                                     StartDate As DateTime?,
                                     StopDate As DateTime?) As Boolean
 
-        Dim sqlparams(4) As SqlParameter
+        Dim sqlparams(3) As SqlParameter
         sqlparams(0) = New SqlParameter("@criChildID", ChildID)
         sqlparams(1) = New SqlParameter("@criProviderID", ProviderID)
         sqlparams(2) = New SqlParameter("@criStartDate", StartDate)

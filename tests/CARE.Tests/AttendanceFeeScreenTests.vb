@@ -194,6 +194,7 @@ Public Class AttendanceFeeScreenTests
         Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "CK" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", payment,
                        "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
         Assert.Contains("name=""transactionAmount""", Site.GetPage("/FamilyFee/CashReceiptEntry/Index"))
+        Assert.Contains("""result"":true", Site.GetPage($"/FamilyFee/CashReceiptEntry/ClearExistingTransaction?familyID={d.FamilyID}&ReferenceNumber=CK{d.FamilyID}&transactionAmount=0"))
         Assert.Contains("""amountRemaining"":0", Site.Post(Button("/FamilyFee/CashReceiptEntry", "Auto apply"), receipt))
         Dim invoices = Site.GetPage("/FamilyFee/CashReceiptEntry/ShowDetail?" & SiteFixture.Form(receipt))
         Assert.Equal("$84.00", Value(invoices, "due"))

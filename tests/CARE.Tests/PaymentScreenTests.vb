@@ -43,6 +43,9 @@ Public Class PaymentScreenTests
         Assert.Contains("Submitted under control number PE" & c.Child, index)
         Assert.Equal(120D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ControlNumber"" = 'PE{c.Child}'")))
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
+        Assert.Contains("""result"":true", Site.Post(Area & "ProviderPaymentEntry/CalculatePayment_Multiple", "DivisionID", "1", "Startdate", "10/1/2026", "Stopdate", "10/31/2026",
+                                                     "ChildID", c.Child, "ProviderID", c.Provider, "PaymentSource", "3", "IncludeAttendance", "1"))
+        Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
     <Fact>
@@ -83,6 +86,10 @@ Public Class PaymentScreenTests
             Assert.Equal(880D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child} AND ""LedgerDate"" = '2026-12-01'")))
             Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(DISTINCT ""VoucherID"") FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}")))
             Assert.Equal(True, CBool(PaymentCase.Scalar($"SELECT bool_and(""OnHold"") FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
+            ' The held payment is deleted from its row.
+            Dim items = Text.RegularExpressions.Regex.Match(Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria), "name=""Items"" value=""([^""]*)""").Groups(1).Value
+            Assert.Contains("""result"":true", Site.Post(Area & "ProviderPaymentQueue/DeleteBulk", "Items", items))
+            Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
         Finally
             Site.Post(Area & "ProviderPaymentQueue/DeletePPQLock")
         End Try
