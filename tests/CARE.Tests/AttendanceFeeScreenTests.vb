@@ -99,6 +99,12 @@ Public Class AttendanceFeeScreenTests
             Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
         Next
         Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
+        ' A day of the provider's attendance on the daily screen.
+        Dim daily As String() = {"View", "2", "ProviderID", d.ProviderID, "ChildID", d.ChildID, "ClassroomID", classroom, "AttendanceDate", "03/17/2025"}
+        Assert.Contains("""result"":true", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=2", "Calculate"), daily))
+        Dim day = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail_Daily", daily)
+        Assert.Contains("""success"":""True""", Site.Post(Regex.Match(day, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value, FormFields(day)))
+        Assert.Equal(55D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
     End Sub
 
     <Fact>
