@@ -67,11 +67,11 @@ Public Class AttendanceFeeScreenTests
     Public Sub J076_MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
         Dim d As New AttendanceFeeData
         Assert.Contains("name=""StartDate""", Site.GetPage("/AttendanceTracking/AttendanceEntry/Index?AttendanceView=1"))
-        Assert.Contains("""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
+        Assert.Contains("""result"":true,""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
         Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d))
         Assert.Equal(31, Regex.Matches(grid, "class=""day""").Count)
         Assert.Equal(21, Regex.Matches(grid, "name=""TimeIn_").Count)
-        Assert.Contains("""success"":""False""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
+        Assert.Contains("""success"":""True""", Site.Post("/AttendanceTracking/AttendanceEntry/SubmitAttendance", FormFields(grid)))
         Assert.Equal(105D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendance"" WHERE ""ChildID"" = @p0", d.ChildID))
 
@@ -92,13 +92,19 @@ Public Class AttendanceFeeScreenTests
         AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""ClassroomID"" = @p0 WHERE ""ScheduleID"" = @p1", CInt(classroom), d.ScheduleID)
         For Each week In {({"", "03/03/2025", "03/07/2025"}), ({classroom, "03/10/2025", "03/14/2025"})}
             Dim criteria As String() = {"ProviderID", d.ProviderID, "ClassroomID", week(0), "StartDate", week(1), "StopDate", week(2), "AttView", "4"}
-            Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria)
+            Assert.Contains("""result"":true", Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria))
             Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
             Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
             Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
             Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
         Next
         Assert.Equal(50D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
+        ' A day of the provider's attendance on the daily screen.
+        Dim daily As String() = {"View", "2", "ProviderID", d.ProviderID, "ChildID", d.ChildID, "ClassroomID", classroom, "AttendanceDate", "03/17/2025"}
+        Assert.Contains("""result"":true", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=2", "Calculate"), daily))
+        Dim day = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail_Daily", daily)
+        Assert.Contains("""success"":""True""", Site.Post(Regex.Match(day, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value, FormFields(day)))
+        Assert.Equal(55D, CDec(AttendanceFeeData.Scalar("SELECT sum(""TotalHours"") FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID)))
     End Sub
 
     <Fact>
@@ -161,19 +167,26 @@ Public Class AttendanceFeeScreenTests
         Dim fields = FormFields(edit)
         fields(Array.IndexOf(fields, "Total") + 1) = "90.00"
         Assert.Equal("90.00", Value(Site.Post("/FamilyFee/FamilyFeeEntry/Update", fields), "total"))
-        Site.Post("/FamilyFee/FamilyFeeEntry/Submit", criteria)
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeEntry/Submit", criteria))
         Assert.Equal(90D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
         Site.Post("/FamilyFee/FamilyFeeEntry/Calculate", criteria)
         Assert.Contains("""duplicate"":true", Site.Post("/FamilyFee/FamilyFeeEntry/CheckDuplicate", criteria))
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Clear"), criteria))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
     End Sub
 
     <Fact>
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
-        AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
-                                  d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
+        Dim queue = Sub() AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
+                                                    d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        queue()
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Delete the filtered set"), filter))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        queue()
         Assert.Equal("84.00", Value(Site.GetPage($"/FamilyFee/FamilyFeeQueue/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025"), "grandtotal"))
-        Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), "DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025")
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), filter))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(84D, d.Balance())
         Assert.Equal(New Date(2025, 4, 1), CDate(AttendanceFeeData.Scalar("SELECT ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0", d.FamilyID)))
@@ -187,6 +200,7 @@ Public Class AttendanceFeeScreenTests
         Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "CK" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", payment,
                        "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
         Assert.Contains("name=""transactionAmount""", Site.GetPage("/FamilyFee/CashReceiptEntry/Index"))
+        Assert.Contains("""result"":true", Site.GetPage($"/FamilyFee/CashReceiptEntry/ClearExistingTransaction?familyID={d.FamilyID}&ReferenceNumber=CK{d.FamilyID}&transactionAmount=0"))
         Assert.Contains("""amountRemaining"":0", Site.Post(Button("/FamilyFee/CashReceiptEntry", "Auto apply"), receipt))
         Dim invoices = Site.GetPage("/FamilyFee/CashReceiptEntry/ShowDetail?" & SiteFixture.Form(receipt))
         Assert.Equal("$84.00", Value(invoices, "due"))
@@ -212,7 +226,10 @@ Public Class AttendanceFeeScreenTests
         Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Calculate"), criteria))
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
-        Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria)
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Clear"), criteria))
+        Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeAdjustmentResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria)
+        Assert.Contains("""result"":true", Site.Post("/FamilyFee/FamilyFeeAdjustment/Post", criteria))
         Assert.Equal(189D, d.Balance())
         ' Posted under the adjustment type, it is counted by the next Calculate, which offers it no more.
         Site.Post("/FamilyFee/FamilyFeeAdjustment/Calculate", criteria)
