@@ -76,11 +76,15 @@ Public Class SiteFixture
         Return Encoding.UTF8.GetString(FetchBytes(session, path, form))
     End Function
 
-    ''' <summary>As Fetch, the bytes of the answer (a file the page returns).</summary>
-    Public Function FetchBytes(session As CookieContainer, path As String, form As String) As Byte()
+    ''' <summary>
+    ''' As Fetch, the bytes of the answer (a file the page returns). Sent once more where no answer came in five minutes:
+    ''' after a connection that it drops, fastcgi-mono-server4 can leave the next request unanswered (nginx logs a 502,
+    ''' then that request hangs), and the same request then goes through.
+    ''' </summary>
+    Public Function FetchBytes(session As CookieContainer, path As String, form As String, Optional again As Boolean = True) As Byte()
         Dim request = CType(WebRequest.Create("http://127.0.0.1:" & Port & path), HttpWebRequest)
         request.CookieContainer = session
-        request.Timeout = 600000
+        request.Timeout = 300000
         If form IsNot Nothing Then
             request.Method = "POST"
             request.ContentType = "application/x-www-form-urlencoded"
@@ -94,6 +98,8 @@ Public Class SiteFixture
             response = request.GetResponse()
         Catch ex As WebException When ex.Response IsNot Nothing
             response = ex.Response
+        Catch ex As WebException When again AndAlso ex.Status = WebExceptionStatus.Timeout
+            Return FetchBytes(session, path, form, False)
         End Try
         Using response
             Dim copy As New MemoryStream
