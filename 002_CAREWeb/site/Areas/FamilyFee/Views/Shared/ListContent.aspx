@@ -4,8 +4,8 @@
 <table class="lines">
     <tr><th>ID</th><th>Family</th><th>Child</th><th>Program</th><th>Provider</th><th>Start</th><th>Stop</th><th>Rate</th><th>Units</th><th>Total</th><th></th></tr>
 <% Dim total As Decimal = 0
+   Dim key As String = ViewContext.Controller.GetType().GetMethod("Edit").GetParameters()(0).Name
    For Each r In CType(Model, IEnumerable)
-       Dim key As String = ViewContext.Controller.GetType().GetMethod("Edit").GetParameters()(0).Name
        total += CDec(r.Total) %>
     <tr><td><%= r.ID %></td><td><%= r.FamilyID %></td><td><%= r.ChildID %></td><td><%= r.ProgramID %></td><td><%= r.ProviderID %></td>
         <td><%= CDate(r.StartDate).ToString("MM/dd/yyyy") %></td><td><%= CDate(r.StopDate).ToString("MM/dd/yyyy") %></td>
