@@ -4,6 +4,15 @@
 // 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing), as does a
 //    submit button so marked to its formaction: it is called from here, its outcome (the action's message or text,
 //    else that it is done) shows above the form, and the page's content is read again, so what it lists is up to date.
+// 3. Checks: a form, or its submit button, names in data-checks the actions its save depends on, a list of
+//    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
+//    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
+//    "ok": true where the answer says that all is well, "message": words for when the answer gives none}. They are
+//    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
+//    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
+// 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
+//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items, a field's
+//    value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -161,6 +170,82 @@ var care = (function () {
         r.send(get ? null : data);
     }
 
+    // Calls an action with a form's fields (and the submit button's, and those a "with" map names) by GET or POST;
+    // done(answer) receives the answer read as JSON where it is, else its text.
+    function ask(url, get, form, submitter, map, done) {
+        var data = form ? new FormData(form) : new FormData(), r = new XMLHttpRequest();
+        if (submitter && submitter.name) data.append(submitter.name, submitter.value);
+        Object.keys(map || {}).forEach(function (p) {
+            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : ((form && fieldValues(form, f)) || [""])[0];
+            data.delete(p); data.append(p, v);
+        });
+        if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
+        r.open(get ? "GET" : "POST", url);
+        r.onload = function () {
+            var a = r.responseText;
+            try { a = JSON.parse(a); } catch (e) { }
+            done(a, r.status);
+        };
+        r.send(get ? null : data);
+    }
+
+    // Whether a check's answer (or its key) flags a problem; a text that is not a yes, no or number is a message.
+    function flags(v) {
+        if (v === null || v === undefined) return false;
+        if (typeof v === "boolean") return v;
+        if (typeof v === "number") return v > 0;
+        if (typeof v === "object") return v.success === false || v.isValid === false || v.result === false || v.valid === false || v.error === true;
+        v = trim(v);
+        if (/^true$/i.test(v)) return true;
+        if (/^(false|0|)$/i.test(v)) return false;
+        return isNumber(v) ? +v > 0 : true;
+    }
+
+    function words(a, c) {
+        var m = typeof a === "string" && !/^(true|false|-?[\d.]+)$/i.test(trim(a)) ? a
+            : a && typeof a === "object" ? [a.message, a.Message, a.msg, a.strMsg, a.error].filter(function (x) { return typeof x === "string" && trim(x); })[0] : "";
+        return trim(String((m && !/<html/i.test(m) ? m : "") || c.message || "Not allowed.").replace(/<br\s*\/?>/gi, " ").replace(/<[^>]*>/g, ""));
+    }
+
+    // Runs a form's checks in turn; go() when none flags a problem.
+    function runChecks(form, submitter, checks, go) {
+        var i = 0;
+        (function next() {
+            if (i >= checks.length) return go();
+            var c = checks[i++];
+            ask(c.url, c.get, form, submitter, c["with"], function (a, status) {
+                if (status >= 400) return show(form, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
+                var v = c.flag && a && typeof a === "object" ? a[c.flag] : a;
+                var bad = c.ok && (v === null || typeof v !== "object") ? !flags(v) : flags(v);
+                if (bad && !(c.allow && a && a[c.allow])) return show(form, [words(a, c)], "errors");
+                next();
+            });
+        })();
+    }
+
+    // Fills an element marked data-fill from its action's answer.
+    function fill(el) {
+        var form = el.form || el.closest("form");
+        ask(el.getAttribute("data-fill"), el.hasAttribute("data-get"), form, null, JSON.parse(el.getAttribute("data-with") || "{}"), function (a, status) {
+            var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
+            if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
+            if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
+            if (el.tagName === "SELECT") {
+                [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
+                (Array.isArray(v) ? v : []).forEach(function (item) {
+                    var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
+                    var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
+                    o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;
+                    o.textContent = k.length ? pick(["Text", "text", "Name", "name", "Description"], 1) : item;
+                    o.selected = !!(k.length && item.Selected);
+                    el.appendChild(o);
+                });
+            } else if (/^(INPUT|TEXTAREA)$/.test(el.tagName)) el.value = v === null || v === undefined ? "" : typeof v === "object" ? JSON.stringify(v) : String(v);
+            else if (typeof v === "string" && /^\s*</.test(v)) el.innerHTML = v;
+            else el.textContent = typeof v === "string" ? v : outcome(status, "application/json", JSON.stringify(v));
+        });
+    }
+
     // The custom-property rules that set a field up: locked, not visible, a default value.
     function applyProperties() {
         (window.careRules || []).forEach(function (rule) {
@@ -185,7 +270,23 @@ var care = (function () {
         });
         show(form, messages, "errors");
         if (messages.length) { e.preventDefault(); return; }
+        var checks = JSON.parse((e.submitter && e.submitter.getAttribute("data-checks")) || form.getAttribute("data-checks") || "[]");
+        if (checks.length && !form.careChecked) {
+            e.preventDefault();
+            runChecks(form, e.submitter, checks, function () {
+                form.careChecked = true;
+                if (form.requestSubmit) form.requestSubmit(e.submitter); else form.submit();
+            });
+            return;
+        }
+        form.careChecked = false;
         if (form.hasAttribute("data-call") || (e.submitter && e.submitter.hasAttribute("data-call"))) { e.preventDefault(); call(form, e.submitter); }
+    });
+    document.addEventListener("change", function (e) {
+        var t = e.target, scope = t.form || document;
+        [].forEach.call(scope.querySelectorAll("[data-fill][data-on]"), function (el) {
+            if (el !== t && el.getAttribute("data-on").split(/\s+/).some(function (f) { return f && named(t, f); })) fill(el);
+        });
     });
     document.addEventListener("DOMContentLoaded", applyProperties);
     return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
