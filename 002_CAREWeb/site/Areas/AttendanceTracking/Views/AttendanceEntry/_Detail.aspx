@@ -43,7 +43,7 @@
         <% For Each meal In {"Breakfast", "Lunch", "Snack", "Dinner"} %>
         <td><input type="checkbox" name="<%= meal %>_<%= id %>" value="true"<%= If(CBool(att.GetType().GetProperty(meal).GetValue(att)), " checked=""checked""", "") %> /></td>
         <% Next %>
-        <td colspan="5"><%= If(att.IsEnrolledDay, "", "not enrolled") %></td>
+        <td colspan="5"><%= If(att.IsEnrolledDay, "", "not enrolled") %> <span data-fill="<%= Url.Action("RestCaretime") %>" data-on="TotalHours_<%= id %>" data-with='{"Hours":"TotalHours_<%= id %>"}'></span></td>
     </tr>
     <% For Each det In a.AttendanceDetailList
            Dim k = id & "_" & det.ID %>
@@ -57,5 +57,21 @@
     <% Next %>
 <% Next %>
 </table>
-<% If ViewData("SecurityRights") Is Nothing OrElse ViewData("SecurityRights").CanEdit Then %><input type="submit" value="Submit" /><% End If %>
+<%  ' Each day's absence is checked (ValidateAbsence) against the best interest and unexcused limits before the grid posts.
+    Dim checks As New List(Of Object)
+    For Each a In Model
+        Dim w = New Dictionary(Of String, String) From {{"AbsenceTypeID", "AbsenceTypeID_" & a.Attendance.ID}, {"AbsenceDate", "=" & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy")}, {"View", "=" & If(daily, 2, 1)}}
+        If daily Then w.Add("ChildID", "=" & a.Attendance.ChildID) ' the monthly grid posts its child (childID)
+        checks.Add(New With {.url = Url.Action("ValidateAbsence"), .flag = "bestInterestIsValid", .ok = True, .[with] = w, .message = "Best interest absences over the limit on " & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") & "."})
+        checks.Add(New With {.url = Url.Action("ValidateAbsence"), .flag = "unexcusedIsValid", .ok = True, .[with] = w, .message = "Unexcused absences over the limit on " & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") & "."})
+    Next %>
+<% If ViewData("SecurityRights") Is Nothing OrElse ViewData("SecurityRights").CanEdit Then %><input type="submit" value="Submit" data-checks="<%= Html.AttributeEncode(New System.Web.Script.Serialization.JavaScriptSerializer().Serialize(checks)) %>" /><% End If %>
+</form>
+<%-- A new detail line for a day, shown here and posted with the grid (its fields name the grid's form); whether an absence type still allows attendance. --%>
+<form id="dayHelpers">
+    <label>New line for <select name="attendanceID"><option value=""></option><% For Each a In Model %><option value="<%= a.Attendance.ID %>"><%= a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") %></option><% Next %></select></label>
+    <table><tbody data-fill="<%= Url.Action("DetailNew") %>" data-get data-on="attendanceID"></tbody></table>
+    <input type="hidden" name="providerID" value="<%= Request("ProviderID") %>" />
+    <label>Absence type <select name="absenceTypeID"><%= Options(CType(ViewData("AbsenceTypes"), IEnumerable(Of Object)), Nothing) %></select></label>
+    <span data-fill="<%= Url.Action("AbsenceEnableAttendance") %>" data-get data-on="absenceTypeID"></span>
 </form>

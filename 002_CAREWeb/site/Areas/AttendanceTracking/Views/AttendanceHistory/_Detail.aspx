@@ -3,6 +3,8 @@
     Dim daily As Boolean = ViewData("View") IsNot Nothing AndAlso CInt(ViewData("View")) = 2
     Dim canDelete As Boolean = CInt(If(ViewData("HasDeleteRights"), 0)) <> 0 AndAlso CInt(If(ViewData("HasFamilyLockedBy8501"), 0)) = 0
     Dim NameFor = Function(items As Object, id As Object) (From i In CType(items, IEnumerable(Of Object)) Where id IsNot Nothing AndAlso i.ID IsNot Nothing AndAlso i.ID.ToString() = id.ToString() Select CStr(i.Name)).FirstOrDefault() %>
+<%  ' A delete is refused while the child's family is locked by the 8501 queue (ValidateLockOnFamily, care.js); the monthly form posts its child (childID).
+    Dim lockCheck = "[{{""url"":""" & Url.Action("ValidateLockOnFamily") & """,""flag"":""result"",""with"":{{{0}""AttendanceDate"":""={1}""}},""message"":""The family is locked by the 8501 queue.""}}]" %>
 <h3>Attendance history</h3>
 <table>
     <tr><th>Date</th><th>Child</th><th>Absence</th><th>Total hours</th><th>Care time</th><th>Meals</th><th>Time in</th><th>Time out</th><th>Hours</th><th>Program</th><th>Classroom</th><th></th></tr>
@@ -18,7 +20,7 @@
         <td><%= Html.Encode(NameFor(ViewData("CareTimes"), att.CareTimeID)) %></td>
         <td><%= If(att.Breakfast, "B ", "") & If(att.Lunch, "L ", "") & If(att.Snack, "S ", "") & If(att.Dinner, "D", "") %></td>
         <td colspan="5"></td>
-        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>"><input type="submit" value="Delete" /></form><% End If %></td>
+        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>" data-checks='<%= Html.Encode(String.Format(lockCheck, """ChildID"":""=" & att.ChildID & """,", att.AttendanceDate.ToString("MM/dd/yyyy"))) %>'><input type="submit" value="Delete" /></form><% End If %></td>
     </tr>
     <% For Each det In a.AttendanceDetailList %>
     <tr class="line"><td colspan="6"></td>
@@ -32,7 +34,7 @@
 </table>
 <% If Not daily And canDelete And Model.Count > 0 Then
        Dim startDate = CDate(Request("StartDate")), stopDate = CDate(Request("StopDate")) %>
-<form data-call method="post" action="<%= Url.Action("Delete") %>">
+<form data-call method="post" action="<%= Url.Action("Delete") %>" data-checks='<%= Html.Encode(String.Format(lockCheck, "", startDate.ToString("MM/dd/yyyy"))) %>'>
     <input type="hidden" name="childID" value="<%= Request("ChildID") %>" /><input type="hidden" name="providerID" value="<%= Request("ProviderID") %>" />
     <input type="hidden" name="startMonth" value="<%= startDate.Month %>" /><input type="hidden" name="startDay" value="<%= startDate.Day %>" /><input type="hidden" name="startYear" value="<%= startDate.Year %>" />
     <input type="hidden" name="stopMonth" value="<%= stopDate.Month %>" /><input type="hidden" name="stopDay" value="<%= stopDate.Day %>" /><input type="hidden" name="stopYear" value="<%= stopDate.Year %>" />

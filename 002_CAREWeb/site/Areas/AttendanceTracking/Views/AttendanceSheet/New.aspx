@@ -1,11 +1,11 @@
 <%@ Page Title="New Attendance Sheet" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>New Attendance Sheet</h2>
-    <%-- CreateAttendanceSheet answers with the new sheet's ID. --%>
+    <%-- CreateAttendanceSheet answers with the new sheet's ID; the child's provider is filled in (ChildProviderInfo). --%>
     <form data-call method="post" action="<%= Url.Action("CreateAttendanceSheet") %>">
         <input type="hidden" name="UserID" value="<%= ViewData("UserID") %>" />
         <input type="hidden" name="DateCreated" value="<%= Date.Today.ToString("MM/dd/yyyy") %>" />
-        <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" /></label>
+        <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" data-fill="<%= Url.Action("ChildProviderInfo") %>" data-get data-key="pvID" data-on="ChildID" /></label>
         <label>Start <input name="StartDate" value="<%= CDate(ViewData("StartDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Stop <input name="StopDate" value="<%= CDate(ViewData("StopDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Program <select name="ProgramID"><option value=""></option>

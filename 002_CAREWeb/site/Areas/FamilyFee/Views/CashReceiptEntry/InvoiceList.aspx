@@ -5,6 +5,7 @@
 <% For Each i In Model %>
     <tr class="invoice"><td><%= i.InvoiceID %></td><td><%= i.InvoiceDate.ToString("MM/dd/yyyy") %></td><td><%= Html.Encode(i.ProgramName) %></td><td><%= Html.Encode(i.ProviderName) %></td>
         <td><%= Html.Encode(i.Description) %></td><td><%= CDec(If(i.BeginningBalance, 0D)).ToString("0.00") %></td>
-        <td><%= CDec(If(i.UnpostedTransactionAmount, 0D)).ToString("0.00") %></td><td class="applied"><%= CDec(If(i.AppliedAmount, 0D)).ToString("0.00") %></td></tr>
+        <td><%= CDec(If(i.UnpostedTransactionAmount, 0D)).ToString("0.00") %></td><td class="applied"><%= CDec(If(i.AppliedAmount, 0D)).ToString("0.00") %></td>
+        <td><form data-call method="get" action="<%= Url.Action("ShowInvoiceDetail", New With {.familyID = Request("familyID"), .invoiceID = i.InvoiceID}) %>"><input type="submit" value="Detail" /></form></td></tr>
 <% Next %>
 </table>

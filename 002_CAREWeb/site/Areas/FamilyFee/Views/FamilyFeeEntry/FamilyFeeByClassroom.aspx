@@ -7,7 +7,7 @@
         <% For Each k In {"DivisionID", "FamilyID", "ChildID", "ProviderID", "ProgramID", "SpecialistID", "DataSource", "PreviouslyBilled"} %>
         <label><%= k %> <input name="<%= k %>" value="<%= ViewData(k) %>" /></label>
         <% Next %>
-        <label>Start <input name="StartDate" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate") %>" /></label>
+        <label>Start <input name="StartDate" id="StartDate_FFClassroom" value="<%= d("StartDate") %>" /></label> <label>Stop <input name="StopDate" id="StopDate_FFClassroom" value="<%= d("StopDate") %>" /></label>
         <input type="hidden" name="UserName" value="<%= ViewData("UserName") %>" />
         <input type="submit" value="Print" />
     </form>

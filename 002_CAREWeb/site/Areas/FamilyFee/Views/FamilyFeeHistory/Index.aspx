@@ -3,7 +3,7 @@
     <h2>Family Fee History</h2>
     <p>Accounting closing date: <%= Html.Encode(ViewData("AccountClosingDate"))%></p>
     <form method="get" action="<%= Url.Action("ShowSummary") %>">
-        <label>Division ID <input name="divisionID" value="0" /></label> <label>Family ID <input name="familyID" value="<%= ViewData("FamilyID") %>" /></label>
+        <label>Division ID <input name="divisionID" value="0" /></label> <label>Family ID <input name="familyID" value="<%= ViewData("FamilyID") %>" /></label> <span data-fill="<%= Url.Action("PopulateFamilyName") %>" data-get data-on="familyID"></span>
         <label>Invoice ID <input name="invoiceID" value="<%= ViewData("InvoiceID") %>" /></label> <%= Html.ActionLink("Invoice numbers", "InvoiceNumberList", New With {.dataSource = 1})%>
         <label>Month <input name="month" /></label> <label>Year <input name="year" /></label>
         <label>Transaction type ID <input name="TransactionTypeID" /></label> <label>Program ID <input name="programID" /></label>
@@ -16,4 +16,5 @@
         <input type="hidden" name="agencyID" value="0" /><input type="hidden" name="limitToProgram" value="false" />
         <input type="submit" value="Search" />
     </form>
+    <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Statement print format" /></form>
 </asp:Content>

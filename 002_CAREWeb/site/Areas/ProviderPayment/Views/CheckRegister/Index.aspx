@@ -17,7 +17,11 @@
     </form>
     <p><%= Html.ActionLink("Print checks", "PrintCheck") %> | <%= Html.ActionLink("Delete checks", "DeleteDateCriteria") %> |
        <%= Html.ActionLink("Funding source transfer", "FundingSourceTransfer") %> | <%= Html.ActionLink("Print register", "ShowCriteriaForm") %> |
-       <%= Html.ActionLink("Export", "ShowExportForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %></p>
+       <%= Html.ActionLink("Export", "ShowExportForm") %></p>
+    <%-- The direct deposit export opens where the system option enables it. --%>
+    <form method="get" action="<%= Url.Action("ShowDirectDepositExportForm") %>" data-checks='[{"url":"<%= Url.Action("CheckDirectDepositExportEnabled") %>","get":true,"flag":"enabled","ok":true,"message":"The direct deposit export is not enabled."}]'><input type="submit" value="Direct deposit export" /></form>
+    <form data-call method="get" action="<%= Url.Action("GetDirectDepositExportFormat") %>"><input type="submit" value="Direct deposit format" /></form>
+    <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Print format" /></form>
     <form data-call method="post" action="<%= Url.Action("PostGarnishment") %>"><input type="submit" value="Post garnishments" /></form>
     <%-- The checks the criteria find, listed on this page (its Void and Reconcile are called from it). --%>
     <% If Request.QueryString("bankAccountID") IsNot Nothing Then Html.RenderAction("ShowList") %>

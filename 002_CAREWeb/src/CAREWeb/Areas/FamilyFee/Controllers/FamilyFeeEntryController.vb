@@ -364,7 +364,8 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
         End Function
 
         Function GetFamilyChildren(familyID As Integer) As JsonResult
-            Dim model = _CAREDataRepository.Children(familyID)
+            ' The children's IDs and names: the entities themselves refer back to their family (a circular reference).
+            Dim model = _CAREDataRepository.Children(familyID).Select(Function(c) New With {.ID = c.ID, .Name = c.ChildName}).ToList()
             Return Json(New With {.children = model}, JsonRequestBehavior.AllowGet)
         End Function
         Function FamilyFeeByClassroom(DivisionID As Nullable(Of Integer), FamilyID As Nullable(Of Integer), ChildID As Nullable(Of Integer), ProviderID As Nullable(Of Integer), ProgramID As Nullable(Of Integer), SpecialistID As Nullable(Of Integer), StartDate As Nullable(Of Date), StopDate As Nullable(Of Date), DataSource As Integer, Optional previouslyBilled As Int16 = 2) As ActionResult
