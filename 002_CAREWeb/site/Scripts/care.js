@@ -11,8 +11,8 @@
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
-//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items, a field's
-//    value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
+//    of its form that data-on names (space-separated) changes: a list's (or datalist's) choices from the answer's items
+//    (or a dictionary's keys and values; options it writes are put in as they are), a field's value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -230,9 +230,9 @@ var care = (function () {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
-            if (el.tagName === "SELECT") {
+            if (/^(SELECT|DATALIST)$/.test(el.tagName) && !(typeof v === "string" && /^\s*</.test(v))) {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
-                (Array.isArray(v) ? v : []).forEach(function (item) {
+                (Array.isArray(v) ? v : v && typeof v === "object" ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
                     var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
                     o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;
