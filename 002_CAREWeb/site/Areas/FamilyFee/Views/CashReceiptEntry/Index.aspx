@@ -7,7 +7,8 @@
         <%-- Names, the family's reference numbers, a receipt's values and what remains of it are filled as the fields change (data-fill). --%>
         <label>Family ID <input name="familyID" data-fill="<%= Url.Action("PopulateChildName") %>" data-key="familyID" data-on="childID" /></label> <span data-fill="<%= Url.Action("PopulateFamilyName") %>" data-get data-on="familyID"></span>
         <label>or child ID <input name="childID" /></label> <span data-fill="<%= Url.Action("PopulateChildName") %>" data-key="ChildName" data-on="childID"></span>
-        <label>Reference number <input name="referenceNumber" /></label> Used: <span data-fill="<%= Url.Action("RequeryReferenceNumber") %>" data-get data-key="referenceNumbers" data-on="familyID"></span>
+        <label>Reference number <input name="referenceNumber" list="referenceNumbers" /></label>
+        <datalist id="referenceNumbers" data-fill="<%= Url.Action("RequeryReferenceNumber") %>" data-get data-key="referenceNumbers" data-on="familyID"></datalist>
         <span data-fill="<%= Url.Action("RequeryTransaction") %>" data-get data-on="familyID referenceNumber"></span>
         <label>Date <input name="transactionDate" id="TransactionDate_Criteria" value="<%= CDate(ViewData("TransactionDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Type <select name="transactionTypeID"><% For Each t In CType(ViewData("TransactionTypes"), IEnumerable(Of CAREData.TransactionType)) %><option value="<%= t.ID %>"><%= Html.Encode(t.Name) %></option><% Next %></select></label>
