@@ -55,6 +55,11 @@ Public Class AttendanceFeeScreenTests
         Return Regex.Match(Site.GetPage(screen), "formaction=""([^""]*)""[^>]*>" & text & "<").Groups(1).Value
     End Function
 
+    ''' <summary>The address that a page's element fills itself from (data-fill) for an action.</summary>
+    Private Shared Function Fill(page As String, action As String) As String
+        Return Regex.Match(page, "data-fill=""([^""]*/" & action & ")""").Groups(1).Value
+    End Function
+
     Private Function March(d As AttendanceFeeData) As String()
         Return {"ChildID", d.ChildID, "ProviderID", d.ProviderID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "View", "1", "AttView", "1"}
     End Function
@@ -108,13 +113,29 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
+    Public Sub J076_TheEntryFillsTheNamesTheGridChecksEachDaysAbsenceBeforeItPostsAndOpensADaysNewLine()
+        Dim d As New AttendanceFeeData
+        Dim index = Site.GetPage("/AttendanceTracking/AttendanceEntry?AttendanceView=1")
+        Assert.StartsWith("Kim Child", Site.GetPage(Fill(index, "PopulateChildName") & "?ChildID=" & d.ChildID))
+        Assert.Contains($"<option value=""{d.ProviderID}"">Provider ", Site.GetPage(Fill(index, "PopulateProviderList") & $"?ChildID={d.ChildID}&StartDate=03/01/2025&StopDate=03/31/2025"))
+        Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d))
+        Dim grid = WebUtility.HtmlDecode(Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", March(d)))
+        ' The submit button's checks: an unexcused absence over the limit (none allowed by the system options) is flagged.
+        Dim check = Regex.Match(grid, "\{""url"":""([^""]*)"",""flag"":""unexcusedIsValid"",""ok"":true,""with"":\{""AbsenceTypeID"":""AbsenceTypeID_(\d+)"",""AbsenceDate"":""=([^""]*)"",""View"":""=1""")
+        Dim up = AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Unexcused','UP',false,false) RETURNING ""AbsenceTypeID""")
+        Assert.Contains("""unexcusedIsValid"":""False""", Site.Post(check.Groups(1).Value, "childID", d.ChildID, "AbsenceTypeID", up, "AbsenceDate", check.Groups(3).Value, "View", "1"))
+        Dim day = check.Groups(2).Value
+        Assert.Contains($"<input form=""attendance"" name=""TimeIn_{day}_1_Add""", Site.GetPage(Fill(grid, "DetailNew") & "?attendanceID=" & day))
+    End Sub
+
+    <Fact>
     Public Sub J077_SubmittedAttendanceIsFoundInHistoryAndDeleted()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim history = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("105", Value(history, "total"))
-        Dim deleteForm = Regex.Match(history, "<form (?:data-call )?method=""post"" action=""([^""]*Delete)"">.*?</form>", RegexOptions.Singleline)
+        Dim deleteForm = Regex.Match(history, "<form (?:data-call )?method=""post"" action=""([^""]*Delete)""[^>]*>.*?</form>", RegexOptions.Singleline)
         Assert.Contains("""success"":true", Site.Post(deleteForm.Groups(1).Value, FormFields(deleteForm.Value)))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0", d.ChildID))
     End Sub
@@ -129,6 +150,26 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""success"":true", Site.Post("/AttendanceTracking/AttendanceHistory/DeleteDaily?AttendanceID=" & day))
         Assert.Equal(0, Count("SELECT (SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""AttendanceHistoryID"" = @p0) + " &
                               "(SELECT count(*) FROM ""tblAttendanceHistoryDetail"" WHERE ""AttendanceHistoryID"" = @p0)", day))
+    End Sub
+
+    <Fact>
+    Public Sub J077_TheHistoryOpensInPlaceAndItsDeleteIsRefusedWhileTheFamilyIsLocked()
+        Dim d As New AttendanceFeeData
+        AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
+                                  d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
+        Dim show = Regex.Match(Site.GetPage("/AttendanceTracking/AttendanceHistory?AttendanceView=1"), "<form data-call id=""criteria"" method=""get"" action=""([^""]*)""").Groups(1).Value
+        Dim history = WebUtility.HtmlDecode(Site.GetPage(show & $"?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025"))
+        Dim check = Regex.Match(history, "action=""[^""]*/Delete"" data-checks='\[\{""url"":""([^""]*)"",""flag"":""result"",""with"":\{""AttendanceDate"":""=([^""]*)""")
+        Assert.Contains("""result"":0", Site.Post(check.Groups(1).Value, "childID", d.ChildID, "AttendanceDate", check.Groups(2).Value))
+        AttendanceFeeData.Execute("INSERT INTO ""tblFENVARIO8501Queue"" (""FamilyID"",""EffectiveDate"") VALUES (@p0, '2025-04-01')", d.FamilyID)
+        Assert.Contains("""result"":1", Site.Post(check.Groups(1).Value, "childID", d.ChildID, "AttendanceDate", check.Groups(2).Value))
+    End Sub
+
+    <Fact>
+    Public Sub J078_TheNewSheetFillsInTheChildsProvider()
+        Dim d As New AttendanceFeeData
+        Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")
+        Assert.Contains($"""pvID"":{d.ProviderID}", Site.GetPage(Fill(page, "ChildProviderInfo") & $"?ChildID={d.ChildID}&StartDate=03/01/2025&StopDate=03/31/2025"))
     End Sub
 
     <Fact>
@@ -176,6 +217,18 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
+    Public Sub J082_TheEntryOpensFeesByClassroomTheTotalAndANewLineOfTheFamilysChildren()
+        Dim d As New AttendanceFeeData
+        Dim index = Site.GetPage("/FamilyFee/FamilyFeeEntry")
+        Dim criteria = $"DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025&PreviouslyBilled=2&DataSource=2"
+        Assert.Contains($"name=""FamilyID"" value=""{d.FamilyID}""", Site.GetPage(Button("/FamilyFee/FamilyFeeEntry", "Fees by classroom") & "?" & criteria))
+        Site.Fetch(Site.Cookies, Button("/FamilyFee/FamilyFeeEntry", "Calculate"), criteria)
+        Assert.Matches("""FeeTotal"":84(\.0+)?\}", Site.GetPage(Fill(index, "UpdateTotals") & "?" & criteria.Replace("FamilyID", "famID")))
+        Dim newLine = Site.GetPage(Regex.Match(index, "href=""([^""]*)"">New fee entry<").Groups(1).Value)
+        Assert.Contains($"{{""id"":{d.ChildID},""name"":""", Site.GetPage(Fill(newLine, "GetFamilyChildren") & "?familyID=" & d.FamilyID))
+    End Sub
+
+    <Fact>
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
         Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
@@ -216,6 +269,30 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("(CK" & d.FamilyID & ") Tj", pdf)
         ' The receipt's amount box, beside its "$": what it applied.
         Assert.Matches("\(60\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", pdf)
+    End Sub
+
+    <Fact>
+    Public Sub J080_TheReceiptChecksItsReferenceBeforeItIsAppliedAndShowsAnInvoicesTransactionsInPlace()
+        Dim d As New AttendanceFeeData
+        Dim invoice = d.PostMarchFees()
+        Dim check = Regex.Match(Site.GetPage("/FamilyFee/CashReceiptEntry"), "data-checks='\[\{""url"":""([^""]*)"",""get"":true,""flag"":""exists""").Groups(1).Value
+        Dim receipt As String() = {"familyID", d.FamilyID, "referenceNumber", "R" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", "2",
+                                   "paymentMethodID", "", "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1"}
+        Assert.Contains("""exists"":0", Site.GetPage(check & "?" & SiteFixture.Form(receipt)))
+        Site.Post(Button("/FamilyFee/CashReceiptEntry", "Auto apply"), receipt)
+        Assert.Contains("""exists"":1", Site.GetPage(check & "?" & SiteFixture.Form(receipt)))
+        Dim detail = Regex.Match(Site.GetPage("/FamilyFee/CashReceiptEntry/ShowDetail?" & SiteFixture.Form(receipt)), "<form data-call method=""get"" action=""([^""]*ShowInvoiceDetail[^""]*)""").Groups(1).Value
+        Assert.Contains($"<tr class=""summary""><td>{invoice}</td>", Site.GetPage(WebUtility.HtmlDecode(detail)))
+    End Sub
+
+    <Fact>
+    Public Sub J081_J083_J085_TheFeeScreensFillInTheFamilysName()
+        Dim d As New AttendanceFeeData
+        Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        For Each screen In {"FamilyFeeAdjustment", "FamilyFeeHistory", "FamilyFeeQueue"}
+            Assert.Contains(name, Site.GetPage(Fill(Site.GetPage("/FamilyFee/" & screen), "PopulateFamilyName") & "?familyID=" & d.FamilyID))
+        Next
+        Assert.Contains("""action"":""PrintStatement""", Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeHistory"), "action=""([^""]*/PrintAction)""").Groups(1).Value))
     End Sub
 
     <Fact>

@@ -143,6 +143,21 @@ Public Class PaymentScreenTests
     End Sub
 
     <Fact>
+    Public Sub CheckRegisterOpensTheDirectDepositExportOnlyWhereTheOptionEnablesIt()
+        Dim page = Site.GetPage(Area & "CheckRegister")
+        Dim check = Text.RegularExpressions.Regex.Match(page, "data-checks='\[\{""url"":""([^""]*)"",""get"":true,""flag"":""enabled"",""ok"":true").Groups(1).Value
+        Try
+            For Each enabled In {"False", "True"}
+                PaymentCase.Scalar($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{enabled}' WHERE ""OptionName"" = 'EnableDirectDepositExport'")
+                Assert.Contains($"""enabled"":{enabled.ToLower()}", Site.GetPage(check))
+            Next
+        Finally
+            PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = 'False' WHERE ""OptionName"" = 'EnableDirectDepositExport'")
+        End Try
+        Assert.Contains("""action"":""Form""", Site.GetPage(Text.RegularExpressions.Regex.Match(page, "action=""([^""]*/PrintAction)""").Groups(1).Value))
+    End Sub
+
+    <Fact>
     Public Sub CheckRegisterListsAPrintedCheckReconcilesAndVoidsIt()
         Dim c = PaymentCase.Create()
         c.Queue()
