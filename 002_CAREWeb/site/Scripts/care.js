@@ -273,9 +273,11 @@ var care = (function () {
         var checks = JSON.parse((e.submitter && e.submitter.getAttribute("data-checks")) || form.getAttribute("data-checks") || "[]");
         if (checks.length && !form.careChecked) {
             e.preventDefault();
-            runChecks(form, e.submitter, checks, function () {
+            var sub = e.submitter;
+            runChecks(form, sub, checks, function () {
+                if (form.hasAttribute("data-call") || (sub && sub.hasAttribute("data-call"))) return call(form, sub);
                 form.careChecked = true;
-                if (form.requestSubmit) form.requestSubmit(e.submitter); else form.submit();
+                form.requestSubmit(sub);
             });
             return;
         }
