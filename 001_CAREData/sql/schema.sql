@@ -5189,12 +5189,13 @@ END$$;
 -- knows these cascades (CAREModel.csdl OnDelete; CAREModel.ssdl names their keys, so rows the model holds, such as a
 -- working schedule row's days, are deleted before their parent and not found gone by the model's own delete).
 -- Left out where the code writes keys that name no row: 0 for none in the family fee work tables' and ledgers' care
--- time, rate type, transaction type and program, in a notice's child without a provider and in a family reminder without
--- a specialist; certificate type 15 of the bulk certificates, which no certificate report type names; the agency image
--- saved under AgencyID 0 before its agency; RMR 1 that a new provider holds until one is chosen (Provider's field
--- default); user -1 of the budget projection's results; document category 1 that the 9600 report files under when no
--- category "96" exists; and the family and provider compliance tasks' record key, which holds a compliance record's key
--- or a reminder's (FamilyReminderRepository, ProviderReminder save their tasks under it).
+-- time and rate type (FamilyFee_Compute) and the queue's and cash receipts' program, in a notice's child without a
+-- provider and in a family reminder without a specialist; certificate type 15 of the bulk certificates, which no
+-- certificate report type names; the agency image saved under AgencyID 0 before its agency; RMR 1 that a new provider
+-- holds until one is chosen (Provider's field default); user -1 of the budget projection's results; and the family and
+-- provider compliance tasks' record key, which holds a compliance record's key or a reminder's (FamilyReminderRepository,
+-- ProviderReminder save their tasks under it). A ledger's transaction type is always one of the seeded types, and a
+-- family document's category one of the categories (the 9600 report's is the seeded category "96").
 -- Likewise the blank industry "0" that the service need and employment forms offer (FamilyIndustries), and the 9600
 -- report key of a signature, which the 8501 queue saves under the queue row's own ID (_8501QueueController.SaveSignature).
 ALTER TABLE "tblChildAbsence" ADD CONSTRAINT "FK_tblChildAbsence_tlkpAbsenceType" FOREIGN KEY ("AbsenceTypeID") REFERENCES "tlkpAbsenceType" ("AbsenceTypeID") DEFERRABLE INITIALLY DEFERRED;
@@ -5353,6 +5354,7 @@ ALTER TABLE "tlnkFamilyCommunication" ADD CONSTRAINT "FK_tlnkFamilyCommunication
 ALTER TABLE "tblFamilyCompliance" ADD CONSTRAINT "FK_tblFamilyCompliance_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlnkFamilySpecialist" ADD CONSTRAINT "FK_tlnkFamilySpecialist_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilyDocument" ADD CONSTRAINT "FK_tblFamilyDocument_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tblFamilyDocument" ADD CONSTRAINT "FK_tblFamilyDocument_tlkpDocumentCategory" FOREIGN KEY ("DocumentCategoryID") REFERENCES "tlkpDocumentCategory" ("DocumentCategoryID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilyEmployment" ADD CONSTRAINT "FK_tblFamilyEmployment_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilySchool" ADD CONSTRAINT "FK_tblFamilySchool_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilySocialWorker" ADD CONSTRAINT "FK_tblFamilySocialWorker_tblFamily" FOREIGN KEY ("FamilyID") REFERENCES "tblFamily" ("FamilyID") DEFERRABLE INITIALLY DEFERRED;
@@ -5410,12 +5412,14 @@ ALTER TABLE "tarcARLedger" ADD CONSTRAINT "FK_tarcARLedger_tblSchedule" FOREIGN 
 ALTER TABLE "tarcARLedger" ADD CONSTRAINT "FK_tarcARLedger_tlkpPaymentMethod" FOREIGN KEY ("PaymentMethodID") REFERENCES "tlkpPaymentMethod" ("PaymentMethodID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tarcARLedger" ADD CONSTRAINT "FK_tarcARLedger_tlkpPaymentType" FOREIGN KEY ("PaymentTypeID") REFERENCES "tlkpPaymentType" ("PaymentTypeID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tarcARLedger" ADD CONSTRAINT "FK_tarcARLedger_tlkpUser" FOREIGN KEY ("UserID") REFERENCES "tlkpUser" ("UserID") DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tarcARLedger" ADD CONSTRAINT "FK_tarcARLedger_tlkpTransactionType" FOREIGN KEY ("TransactionTypeID") REFERENCES "tlkpTransactionType" ("TransactionTypeID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tblProgram" FOREIGN KEY ("ProgramID") REFERENCES "tblProgram" ("ProgramID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tblProvider" FOREIGN KEY ("ProviderID") REFERENCES "tblProvider" ("ProviderID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tlkpPaymentType" FOREIGN KEY ("PaymentTypeID") REFERENCES "tlkpPaymentType" ("PaymentTypeID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tlkpUser" FOREIGN KEY ("UserID") REFERENCES "tlkpUser" ("UserID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tlkpPaymentMethod" FOREIGN KEY ("PaymentMethodID") REFERENCES "tlkpPaymentMethod" ("PaymentMethodID") DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tblARLedger" ADD CONSTRAINT "FK_tblARLedger_tlkpTransactionType" FOREIGN KEY ("TransactionTypeID") REFERENCES "tlkpTransactionType" ("TransactionTypeID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilyFeeProjectionResult" ADD CONSTRAINT "FK_tblFamilyFeeProjectionResult_tblProgram" FOREIGN KEY ("ProgramID") REFERENCES "tblProgram" ("ProgramID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilyFeeProjectionResult" ADD CONSTRAINT "FK_tblFamilyFeeProjectionResult_tblProvider" FOREIGN KEY ("ProviderID") REFERENCES "tblProvider" ("ProviderID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblFamilyFeeProjectionResult" ADD CONSTRAINT "FK_tblFamilyFeeProjectionResult_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
@@ -5617,9 +5621,9 @@ ALTER TABLE "tblSchedule" ADD CONSTRAINT "FK_tblSchedule_tlkpCertificateStatus" 
 ALTER TABLE "tlnkFamilyNOAChildSchedule" ADD CONSTRAINT "FK_tlnkFamilyNOAChildSchedule_tblSchedule" FOREIGN KEY ("ScheduleID") REFERENCES "tblSchedule" ("ScheduleID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tblSchool" ADD CONSTRAINT "FK_tblSchool_tlkpSchoolDistrict" FOREIGN KEY ("SchoolDistrictID") REFERENCES "tlkpSchoolDistrict" ("SchoolDistrictID") DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpSchoolDistrictVacation" ADD CONSTRAINT "FK_tlkpSchoolDistrictVacation_tlkpSchoolDistrict" FOREIGN KEY ("SchoolDistrictID") REFERENCES "tlkpSchoolDistrict" ("SchoolDistrictID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
-ALTER TABLE "tlkpSchoolTrack" ADD CONSTRAINT "FK_tlkpSchoolTrack_tblSchool" FOREIGN KEY ("SchoolID") REFERENCES "tblSchool" ("SchoolID") DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tlkpSchoolTrack" ADD CONSTRAINT "FK_tlkpSchoolTrack_tblSchool" FOREIGN KEY ("SchoolID") REFERENCES "tblSchool" ("SchoolID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpSchoolTrack" ADD CONSTRAINT "FK_tlkpSchoolTrack_tlkpTemplateSchoolTrack" FOREIGN KEY ("TemplateSchoolTrackID") REFERENCES "tlkpTemplateSchoolTrack" ("TemplateSchoolTrackID") DEFERRABLE INITIALLY DEFERRED;
-ALTER TABLE "tlkpSchoolTrackVacation" ADD CONSTRAINT "FK_tlkpSchoolTrackVacation_tlkpSchoolTrack" FOREIGN KEY ("SchoolTrackID") REFERENCES "tlkpSchoolTrack" ("SchoolTrackID") DEFERRABLE INITIALLY DEFERRED;
+ALTER TABLE "tlkpSchoolTrackVacation" ADD CONSTRAINT "FK_tlkpSchoolTrackVacation_tlkpSchoolTrack" FOREIGN KEY ("SchoolTrackID") REFERENCES "tlkpSchoolTrack" ("SchoolTrackID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpTemplateSchoolTrackVacation" ADD CONSTRAINT "FK_tlkpTemplateSchoolTrackVacation_tlkpTemplateSchoolTrack" FOREIGN KEY ("TemplateSchoolTrackID") REFERENCES "tlkpTemplateSchoolTrack" ("TemplateSchoolTrackID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlkpSchoolTrackVacation" ADD CONSTRAINT "FK_tlkpSchoolTrackVacation_tlkpTemplateSchoolTrackVacation" FOREIGN KEY ("TemplateSchoolTrackVacationID") REFERENCES "tlkpTemplateSchoolTrackVacation" ("TemplateSchoolTrackVacationID") ON DELETE CASCADE DEFERRABLE INITIALLY DEFERRED;
 ALTER TABLE "tlnkSpecialistUser" ADD CONSTRAINT "FK_tlnkSpecialistUser_tlkpSpecialist" FOREIGN KEY ("SpecialistID") REFERENCES "tlkpSpecialist" ("SpecialistID") DEFERRABLE INITIALLY DEFERRED;

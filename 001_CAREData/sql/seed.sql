@@ -452,6 +452,18 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'PreviewReport', 'Preview Report', 2, 'PreviewReport'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'PreviewReport');
 
+-- The other security objects the code looks rights up by (FindObjectRights/FindAllObjectRights): the child's, family
+-- employment's, provider's, schedule's, attendance sheet's and program's subforms and fields, the payment queue's voucher
+-- date and the reports' "all specialists" rights.
+INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
+SELECT (SELECT max("ObjectID") FROM "tlkpObject") + row_number() OVER (), n, n, 1, n
+FROM unnest(ARRAY['ChildRaceForm', 'Child_subPaymentsForm', 'SSN', 'FamilyEmploymentScheduleForm', 'NewAttendanceSheetIDForm',
+                  'ProviderLaserficheDocumentForm', 'ProviderLogNotesForm_SMS', 'ProviderOnScheduleForm', 'ProviderRMRForm',
+                  'ProviderTaxID', 'ScheduleClassroomForm', 'ScheduleCopyForm', 'ScheduleRates', 'Schedule_subInvoiceForm',
+                  'SetupProgramForm_ExtraFields', 'ProviderPaymentQueueVoucherDateForm', 'CaseloadReport_AllowAllSpecialists',
+                  'FamilyReport_AllowAllSpecialists', 'FamilyRecertificationReport_AllowAllSpecialists']) n
+WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
+
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")
 SELECT "ObjectID", 1, "ObjectID", true, true, true, true FROM "tlkpObject";
 
@@ -518,6 +530,13 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
     SELECT v.n, v.c, true FROM (VALUES ('Regular', '01'), ('Vacation', '02')) v(n, c)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" t WHERE t."PaymentTypeCode" = v.c);
+-- The document category that the 9600 report files its signed report under (MELRATIA9600ReportController: code 96).
+INSERT INTO "tlkpDocumentCategory" ("DocumentCategory", "DocumentCategoryCode")
+    SELECT '9600 Report', '96' WHERE NOT EXISTS (SELECT 1 FROM "tlkpDocumentCategory" WHERE "DocumentCategoryCode" = '96');
+-- The payment type that the waived/delinquent fee form takes by its code WF (ProviderPaymentEntryController
+-- WaivedDelinquentFee); its own form, so not listed on the payment entry.
+INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
+    SELECT 'Waived Fee', 'WF', false WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" WHERE "PaymentTypeCode" = 'WF');
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');

@@ -4,7 +4,8 @@
 ' it reads (lazy loading in a loop). An import that returns no rows:
 ' EF reads the rows it affected from the reader, and SQL Server counts the rows a procedure changed, so the
 ' function's own integer result (its count) is handed back as RecordsAffected of an empty reader.
-' OUT/INOUT values reach the output parameters through Npgsql as the function's row is read.
+' OUT/INOUT values reach the output parameters through Npgsql as the function's row is read. Strings go in and come
+' out through SqlGenerator.Escape/Unescape (character 0).
 Imports System.Data.Common
 Imports Npgsql
 
@@ -30,7 +31,15 @@ Friend NotInheritable Class FunctionCommand
         End Using
     End Function
 
+    ' The strings EF set as parameter values, as SqlGenerator.Escape stores them.
+    Private Sub EscapeParameters()
+        For Each p As NpgsqlParameter In _inner.Parameters
+            If p.Direction <> ParameterDirection.Output Then p.Value = SqlGenerator.Escape(p.Value)
+        Next
+    End Sub
+
     Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
+        EscapeParameters()
         If Not _nonQuery Then Return ReadWhole(_inner.ExecuteReader())
         Dim count = -1
         Using r = _inner.ExecuteReader()
@@ -44,7 +53,8 @@ Friend NotInheritable Class FunctionCommand
     End Function
 
     Public Overrides Function ExecuteScalar() As Object
-        Return _inner.ExecuteScalar()
+        EscapeParameters()
+        Return SqlGenerator.Unescape(_inner.ExecuteScalar())
     End Function
 
     Public Overrides Sub Prepare()
@@ -141,6 +151,9 @@ Friend NotInheritable Class FunctionCommand
                 Dim values(reader.FieldCount - 1) As Object
                 While reader.Read()
                     reader.GetValues(values)
+                    For i = 0 To values.Length - 1
+                        values(i) = SqlGenerator.Unescape(values(i))
+                    Next
                     table.Rows.Add(values)
                 End While
             Loop While reader.NextResult()

@@ -162,6 +162,34 @@ Friend NotInheritable Class SqlGenerator
         Return If(n = "tinyint", "smallint", n)
     End Function
 
+    ' PostgreSQL text holds no character 0, which SQL Server's columns keep (encoded values such as StrEncode's hold
+    ' any character): a string written is stored with each character 0 as EscapeChar "0" and each EscapeChar doubled,
+    ' and Unescape gives it back as it was when it is read.
+    Friend Const EscapeChar As Char = ChrW(&HE000)
+
+    Friend Shared Function Escape(v As Object) As Object
+        Dim s = TryCast(v, String)
+        If s Is Nothing OrElse (s.IndexOf(ChrW(0)) < 0 AndAlso s.IndexOf(EscapeChar) < 0) Then Return v
+        Return s.Replace(EscapeChar, EscapeChar & EscapeChar).Replace(ChrW(0), EscapeChar & "0")
+    End Function
+
+    Friend Shared Function Unescape(v As Object) As Object
+        Dim s = TryCast(v, String)
+        If s Is Nothing OrElse s.IndexOf(EscapeChar) < 0 Then Return v
+        Dim b As New Text.StringBuilder(s.Length)
+        Dim i = 0
+        While i < s.Length
+            If s(i) = EscapeChar AndAlso i + 1 < s.Length Then
+                i += 1
+                b.Append(If(s(i) = "0"c, ChrW(0), s(i)))
+            Else
+                b.Append(s(i))
+            End If
+            i += 1
+        End While
+        Return b.ToString()
+    End Function
+
     Private Shared Function NewParameter(name As String, k As PrimitiveTypeKind) As NpgsqlParameter
         Dim t As NpgsqlDbType
         Select Case k
@@ -551,7 +579,7 @@ Friend NotInheritable Class SqlGenerator
         If _dml Then
             ' Values written by inserts and updates travel as parameters.
             Dim p = NewParameter("p" & _cmd.Parameters.Count.ToString(CultureInfo.InvariantCulture), k)
-            p.Value = c.Value
+            p.Value = Escape(c.Value)
             _cmd.Parameters.Add(p)
             Return "@" & p.ParameterName
         End If
@@ -559,7 +587,7 @@ Friend NotInheritable Class SqlGenerator
         Dim v = c.Value
         Select Case k
             Case PrimitiveTypeKind.Boolean : Return If(CBool(v), "TRUE", "FALSE")
-            Case PrimitiveTypeKind.String : Return "CAST('" & CStr(v).Replace("'", "''") & "' AS text)"
+            Case PrimitiveTypeKind.String : Return "CAST('" & CStr(Escape(v)).Replace("'", "''") & "' AS text)"
             Case PrimitiveTypeKind.DateTime : Return "CAST('" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.ffffff", CultureInfo.InvariantCulture) & "' AS timestamp)"
             Case PrimitiveTypeKind.Guid : Return "CAST('" & v.ToString() & "' AS uuid)"
             Case PrimitiveTypeKind.Binary : Return "CAST('\x" & BitConverter.ToString(DirectCast(v, Byte())).Replace("-", "") & "' AS bytea)"

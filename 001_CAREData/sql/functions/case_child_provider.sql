@@ -1028,13 +1028,20 @@ LANGUAGE sql STABLE AS $$
                                                           WHERE l."ProviderRequestDocumentationID" = "criProviderRequestForDocumentationID"), "criAssigned")
 $$;
 
--- ProviderLogNotesRepository.List (listed for utilities; the provider's log-notes tab needs it): the provider's log
--- notes whose text holds criquery (all for an empty query), newest first.
+-- ProviderLogNotesRepository.List and ListByQuery: the provider's log notes, newest first. criquery is the log notes
+-- search form's comma-separated terms in their order: a text the note holds, then the log date's range (from, to);
+-- an empty term (or an empty query) does not filter.
 CREATE OR REPLACE FUNCTION "Provider_subLogNotes"("criProviderID" integer DEFAULT NULL, "criquery" text DEFAULT NULL)
 RETURNS SETOF "tlnkProviderLog"
 LANGUAGE sql STABLE AS $$
-    SELECT l.* FROM "tlnkProviderLog" l
-    WHERE l."ProviderID" = "criProviderID" AND (coalesce("criquery", '') = '' OR l."LogNotes" ILIKE '%' || "criquery" || '%')
+    SELECT l.* FROM "tlnkProviderLog" l,
+        (SELECT trim(t[1]) AS txt,
+                CASE WHEN trim(t[2]) ~ '^\d{1,4}[-/.]\d{1,2}[-/.]\d{1,4}' THEN trim(t[2])::date END AS dfrom,
+                CASE WHEN trim(t[3]) ~ '^\d{1,4}[-/.]\d{1,2}[-/.]\d{1,4}' THEN trim(t[3])::date END AS dto
+         FROM string_to_array(coalesce("criquery", ''), ',') t) q
+    WHERE l."ProviderID" = "criProviderID"
+      AND (coalesce(q.txt, '') = '' OR l."LogNotes" ILIKE '%' || q.txt || '%')
+      AND (q.dfrom IS NULL OR l."LogDate" >= q.dfrom) AND (q.dto IS NULL OR l."LogDate" < q.dto + 1)
     ORDER BY l."LogDate" DESC NULLS LAST, l."ProviderLogID" DESC
 $$;
 
