@@ -41,6 +41,30 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
+    ''' <summary>J003: the administrator saves a child's SSN on update (bound with the rights on the object SSN).</summary>
+    <Fact>
+    Public Sub ChildSSNIsSavedOnUpdate()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim name = "Kid" & TestData.UniqueText()
+        Dim childID = ChildProviderData.NewChild(Site, familyID, name)
+        Site.Post("/CaseManagement/Child/Update/" & childID, ChildProviderData.ChildFields(familyID, name, "03/04/2021").Concat({"SSN", "123-45-6789"}).ToArray())
+        Assert.Equal("123-45-6789", AttendanceFeeData.Scalar("SELECT ""SSN"" FROM ""tblChild"" WHERE ""ChildID"" = @p0", childID))
+    End Sub
+
+    ''' <summary>J062: the log notes' search terms (a text, then the log date's range) list the note they match and not another.</summary>
+    <Fact>
+    Public Sub LogNotesAreFoundByTextAndByDateRange()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        For Each note In {"01/10/2027|called about fees", "03/10/2027|visited the site"}
+            Site.Post("/CaseManagement/ProviderLogNotes/Create?parentId=" & providerID, "ProviderID", providerID.ToString(), "LogDate", note.Split("|"c)(0), "LogNotes", note.Split("|"c)(1), "Viewed", "false")
+        Next
+        Dim search = Function(query As String) Site.GetPage("/CaseManagement/ProviderLogNotes/ListBySearchQuery?parentId=" & providerID & "&query=" & Uri.EscapeDataString(query))
+        For Each found In {search("fees,,"), search(",01/01/2027,01/31/2027")}
+            Assert.Contains("called about fees", found)
+            Assert.DoesNotContain("visited the site", found)
+        Next
+    End Sub
+
     ''' <summary>J003: a child is deleted with its race, absence and leave of absence.</summary>
     <Fact>
     Public Sub ChildIsDeletedWithItsRaceAbsenceAndLOA()

@@ -59,7 +59,7 @@ Public Class FamilyScreenTests
 
         Dim billed = AddFamily("Fee" & TestData.UniqueText())
         Sql("INSERT INTO ""tblARLedger"" (""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
-            "SELECT 0, 0, '2026-01-01', " & billed & ", 5, 0, min(""UserID""), false FROM ""tlkpUser""")
+            "SELECT 0, 0, '2026-01-01', " & billed & ", 5, 1, min(""UserID""), false FROM ""tlkpUser""")
         Assert.Contains("This Family has family fees in the system. The Family cannot be deleted.", Site.Post("/CaseManagement/Family/Delete/" & billed))
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = " & billed)))
     End Sub
@@ -403,7 +403,7 @@ Public Class FamilyScreenTests
         Dim id = AddFamily("Plan" & TestData.UniqueText())
         Dim invoice = CInt(Sql("SELECT ""spGetNextID""('InvoiceID')"))
         Sql("INSERT INTO ""tblARLedger"" (""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"")
-             VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 0, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 0, 1, false)")
+             VALUES ('2026-01-01', 0, " & invoice & ", '2026-01-01', " & id & ", 120, 1, 1, false), ('2026-01-05', 0, " & invoice & ", '2026-01-01', " & id & ", -20, 2, 1, false)")
         Assert.Contains(">" & invoice & "<", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/Add?parentId=" & id))
 
         Dim queued = Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Create?parentId=" & id, "FamilyID", id.ToString(), "CreationDate", "02/01/2026",

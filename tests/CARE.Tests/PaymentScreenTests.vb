@@ -48,6 +48,19 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
+    ''' <summary>J088: the waived/delinquent fee form takes the payment type coded WF and its post saves the fee.</summary>
+    <Fact>
+    Public Sub WaivedDelinquentFeeIsSavedUnderThePaymentTypeWF()
+        Dim c = PaymentCase.Create()
+        Dim form = Site.GetPage(Area & $"ProviderPaymentEntry/WaivedDelinquentFee?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026")
+        Dim wf = PaymentCase.Scalar("SELECT ""PaymentTypeID"" FROM ""tlkpPaymentType"" WHERE ""PaymentTypeCode"" = 'WF'").ToString()
+        Assert.Contains("name=""PaymentTypeID"" value=""" & wf & """", form)
+        Dim fields = Text.RegularExpressions.Regex.Matches(form, "<input type=""hidden"" name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match)().
+            SelectMany(Function(m) {m.Groups(1).Value, Net.WebUtility.HtmlDecode(m.Groups(2).Value)}).ToArray()
+        Site.Post(Area & "ProviderPaymentEntry/CreateWaivedDelinquentFee", fields)
+        Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentWaivedDelinquentFee"" WHERE ""ChildID"" = {c.Child} AND ""ProviderID"" = {c.Provider}")))
+    End Sub
+
     <Fact>
     Public Sub FixedPaymentEntryCalculatesAndSubmitsAMonthlyPayment()
         Dim c = PaymentCase.Create()

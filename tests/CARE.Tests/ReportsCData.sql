@@ -97,9 +97,9 @@ BEGIN
         false, 1, false, true, '2026-03-10', '2026-04-15', false, 0, false, false, false, false, 'CN__T__');
     INSERT INTO "tblARLedger" ("LedgerID", "LedgerDate", "BatchID", "InvoiceID", "InvoiceDate", "FamilyID", "ChildID", "ProgramID", "ProviderID",
         "StartDate", "StopDate", "Total", "TransactionTypeID", "Description", "UserID", "Void")
-    VALUES (ar, '2026-02-01', 1, inv, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee February __T__', 1, false),
-           (ar + 1, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 0, 'Fee again __T__', 1, false),
-           (ar + 2, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 0, 'Fee March __T__', 1, false);
+    VALUES (ar, '2026-02-01', 1, inv, '2026-02-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 1, 'Fee February __T__', 1, false),
+           (ar + 1, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-02-01', '2026-02-28', 150, 1, 'Fee again __T__', 1, false),
+           (ar + 2, '2026-03-01', 1, inv2, '2026-03-01', fam, kid, prog, prov, '2026-03-01', '2026-03-31', 75.5, 1, 'Fee March __T__', 1, false);
     INSERT INTO "tlkpTransactionType" ("TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES ('Receipt __T__', 'R', true)
     RETURNING "TransactionTypeID" INTO tt;
     INSERT INTO "tblCashReceiptResult" ("CashReceiptID", "InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",

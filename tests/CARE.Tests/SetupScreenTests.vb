@@ -247,6 +247,35 @@ Public Class SetupScreenTests
             "(SELECT count(*) FROM ""tlkpTemplateSchoolTrackVacation"" WHERE ""TemplateSchoolTrackID"" = @p0)", CInt(template))))
     End Sub
 
+    ''' <summary>J321: a school goes with its tracks and their vacations; one that a child attends is refused.</summary>
+    <Fact>
+    Public Sub ASchoolGoesWithItsTracksAndTheirVacationsUnlessAChildAttendsIt()
+        Dim tag = TestData.UniqueText()
+        Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
+        Dim AddSchool = Function() Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
+        Dim school = AddSchool(), attended = AddSchool()
+        Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
+        Dim track = CInt(AttendanceFeeData.Scalar("SELECT ""SchoolTrackID"" FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0", CInt(school)))
+        Site.Post("/Setup/SchoolTrackVacation/Create?parentId=" & track, "SchoolTrackID", track.ToString(), "Name", "Break " & tag, "StartDate", "03/01/2026", "StopDate", "03/05/2026")
+        Assert.Contains("successfully deleted", Site.Post("/Setup/School/Delete/" & school & "?parentId=" & district))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblSchool"" WHERE ""SchoolID"" = @p0) + " &
+            "(SELECT count(*) FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0) + (SELECT count(*) FROM ""tlkpSchoolTrackVacation"" WHERE ""SchoolTrackID"" = @p1)", CInt(school), track)))
+        AttendanceFeeData.Execute("INSERT INTO ""tlnkChildSchool"" (""ChildID"", ""SchoolID"") VALUES (@p0, @p1)", New AttendanceFeeData().ChildID, CInt(attended))
+        Site.Post("/Setup/School/Delete/" & attended & "?parentId=" & district)
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchool"" WHERE ""SchoolID"" = @p0", CInt(attended))))
+    End Sub
+
+    ''' <summary>J265: a document category that a family document files under is refused (the database's key).</summary>
+    <Fact>
+    Public Sub ADocumentCategoryInUseIsRefused()
+        Dim tag = TestData.UniqueText()
+        Dim category = Regex.Match(Site.Post("/Setup/DocumentCategory/Create?parentId=0", "Name", "Category " & tag, "Code", "C"), "/Setup/DocumentCategory/Edit/(\d+)").Groups(1).Value
+        AttendanceFeeData.Execute("INSERT INTO ""tblFamilyDocument"" (""FamilyID"", ""DocumentCategoryID"", ""DocumentDate"", ""DocumentDescription"") VALUES (@p0, @p1, '2026-03-01', @p2)",
+                                  New AttendanceFeeData().FamilyID, CInt(category), "Stub " & tag)
+        Site.Post("/Setup/DocumentCategory/Delete/" & category)
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpDocumentCategory"" WHERE ""DocumentCategoryID"" = @p0", CInt(category))))
+    End Sub
+
     <Fact>
     Public Sub AgencyIsAddedGivenALogoEditedAndDeleted()
         Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")

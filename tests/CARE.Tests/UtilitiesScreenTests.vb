@@ -110,6 +110,30 @@ Public Class UtilitiesScreenTests
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
     End Sub
 
+    ''' <summary>J356: an encoded password (StrEncode's output holds any character, 0 too) is saved for a new user on each of
+    ''' twenty tries, and such a value is read back as it was written.</summary>
+    <Fact>
+    Public Sub EncodedPasswordsAreSavedEveryTimeAndReadBackEqual()
+        Dim tag = TestData.UniqueText()
+        For i = 1 To 20
+            Assert.Equal("True", Site.Post("/Security/Group/NewUser", "Role", "Administrator", "UserName", "enc" & i & tag, "Password", "Pw" & i & tag, "Firstname", "New",
+                                           "Lastname", "Enc" & tag, "ForcePasswordChange", "false", "PasswordExpirationDays", "0"))
+        Next
+        Assert.Equal(20L, CLng(Sql("SELECT count(*) FROM ""tlkpUser"" WHERE ""LastName"" = @p0 AND ""Password"" IS NOT NULL", "Enc" & tag)))
+        Dim encoded = ""
+        Do Until encoded.Contains(ChrW(0))
+            encoded = Global.CAREWeb.Utilities.StrEncode("Pw" & tag, 1, 1, True)
+        Loop
+        Dim logon = "enc1" & tag
+        Using db As New CAREEntities
+            db.Users.Single(Function(u) u.Logon = logon).Password = encoded
+            db.SaveChanges()
+        End Using
+        Using db As New CAREEntities
+            Assert.Equal(encoded, db.Users.Single(Function(u) u.Logon = logon).Password)
+        End Using
+    End Sub
+
     ''' <summary>J347/J356: a user who has signed in (its preferences) and has a division is deleted on either security screen,
     ''' with them; a user the audit log names is refused.</summary>
     <Fact>
