@@ -585,7 +585,7 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('DisplayAdjustmentFactors8501Detail', 'False'), ('DisplayAdjustmentFactors9500Detail', 'False'),
         ('FamilyDivisionHistory', 'True'), ('OnlyShowMyCaseLoad', 'False'), ('PreExportErrorReport', 'False'),
         ('SetWaiveFeeForIncomeEntryBasedOnIncomeSource', 'False'), ('TimesheetEntryNullScheduleStartDate', 'False'),
-        ('VoucherExportToFile', 'False'), ('DefaultExportFile', ''), ('TimeSheetDueDay', '5'), ('FoodProgramEligibilityAgencyName', ''),
+        ('VoucherExportToFile', 'False'), ('DefaultExportFile', ''), ('ATSAdminPassword', ''), ('TimeSheetDueDay', '5'), ('FoodProgramEligibilityAgencyName', ''),
         ('CheckRegisterFormat', '1'), ('FENVARIO8501Format', '1'), ('FENVARIO9500Format', '1'), ('FamilyFeeReceiptFormat', '1'),
         ('ProjectionFormat', '1'), ('ProviderPaymentRequestFormat', '1'), ('ProviderPaymentRequestProviderAddress', '1'),
         ('TimeSheetReportFormat', '11'), ('HourlyChildCountFormat', '0'), ('SignInSheetFormat', '0'), ('MELRATIA9600FamilyAddress', '1'),
