@@ -101,6 +101,13 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J142_RegisterMarksDaysWithTheLettersOfItsKey()
+        ' February: present 2 and 3, excused (Ill) on the 4th, the other scheduled weekdays unexcused.
+        Assert.Contains("Kid" & T & " Kim 1 1 A U U ", ReportsATests.Texts(Report("/Reports/EnrollmentAttendanceRegisterReport/DisplayReport",
+                        "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1")))
+    End Sub
+
+    <Fact>
     Public Sub J121_J150_CriteriaFormsOpen()
         For Each form In {"CD9608BReport", "CD9608Report", "CDD801AReport", "CDD801BReport", "CertificateReport", "CertificateStatusReport", "CheckRegisterReport",
                           "ChildAbsenceReport", "ChildAgingReport", "ChildAndAdultCareFoodProgramReport", "ChildCareServiceAgreementReport",

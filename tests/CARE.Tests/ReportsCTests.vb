@@ -116,6 +116,21 @@ Public Class ReportsCTests
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")
     End Sub
 
+    <Fact>
+    Public Sub J152_EnteredAndPostedReceiptsOfTheSameNumberPrintApart()
+        ' The family's receipts posted (in a division of its own), then 10.10 entered on 20 April under the ledger ID of the posted 61.
+        Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam)
+        Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", div.ToString(), "UserID", "1")
+        Dim id = Sql("INSERT INTO ""tblCashReceiptResult"" (""CashReceiptID"", ""InvoiceID"", ""FamilyID"", ""ProgramID"", ""TransactionDate"", ""TransactionTypeID"", " &
+                     """ReferenceNo"", ""PaymentAmount"", ""AppliedAmount"", ""UserID"") SELECT ""LedgerID"", ""InvoiceID"", ""FamilyID"", coalesce(""ProgramID"", 0), '2026-04-20', " &
+                     """TransactionTypeID"", ""ReferenceNo"", 10.10, 10.10, 1 FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam & " AND ""Total"" = -61 RETURNING ""CashReceiptID""")
+        Dim texts = ReportsATests.Texts(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", div.ToString(), "FamilyID", Fam.ToString(),
+                                               "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026"))
+        Assert.Contains("RECEIPT " & id & " No. 4/20/2026 12:00:00 DATE 10.1000 ", texts)
+        Assert.Contains("RECEIPT -" & id & " No. 3/10/2026 12:00:00 DATE 61.0000 ", texts)
+    End Sub
+
     <Theory>
     <InlineData("FamilyFeesByClassroomReport")>
     <InlineData("FamilyFeeSummaryByClassroomReport")>
@@ -154,8 +169,17 @@ Public Class ReportsCTests
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                           "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
         AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
-        Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" + ""_1600"" + ""_730"" " &
+        Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" " &
                                  "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
+    End Sub
+
+    <Fact>
+    Public Sub J179_HourlySubtotalsCountTheChildrenOfEachHalfHour()
+        ' Scheduled 8:00 to 16:00: the subtotals from 7:30 to 22:00 count the child from 8:00 through 15:30 only.
+        Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
+                          "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0")
+        Dim texts = ReportsATests.Texts(file)
+        Assert.Contains("Hourly Subtotals 0 " & String.Join(" ", Enumerable.Repeat("1", 16)) & " " & String.Join(" ", Enumerable.Repeat("0", 13)) & " ", texts)
     End Sub
 
     <Fact>

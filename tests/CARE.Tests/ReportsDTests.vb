@@ -74,6 +74,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J195_CheckDateRangeIsTheCriteriasCheckDates()
+        ' Paid 5 April for March's service: the heading gives the dates asked for.
+        AssertPdf(Report("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/05/2026&StopDate=04/06/2026&BatchNumberFrom=2&BatchNumberTo=2"),
+                  "CASE{T}|4/5/2026 - 4/6/2026")
+    End Sub
+
+    <Fact>
     Public Sub J184_DateChecks()
         Assert.Contains("You must enter a start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StopDate=02/13/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StartDate=02/13/2026&StopDate=02/02/2026"))

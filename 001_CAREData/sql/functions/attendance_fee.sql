@@ -1177,7 +1177,9 @@ $$;
 
 -- Written here because cash receipt entry prints its receipts with it: the family's receipts, entered (tblCashReceiptResult)
 -- or posted (tblARLedger rows with a reference number other than fees, adjustments and payment plan rows), one row per invoice applied
--- to, with the family's and the agency's addresses. Criteria left 0 or NULL match everything.
+-- to, with the family's and the agency's addresses. Criteria left 0 or NULL match everything. The layouts print and group
+-- each receipt by CashReceiptID: an entered receipt's own ID, a posted one's ledger row ID negated (as the invoice list marks
+-- rows that are no entered receipt), so that the two tables' IDs never meet.
 CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
     "criReferenceNo" text DEFAULT NULL, "criUserID" integer DEFAULT NULL)
@@ -1190,7 +1192,7 @@ LANGUAGE sql STABLE AS $$
         SELECT r."CashReceiptID" AS id, r."FamilyID", r."InvoiceID", r."TransactionDate", r."ReferenceNo", r."PaymentAmount", r."AppliedAmount", r."UserID"
         FROM "tblCashReceiptResult" r
         UNION ALL
-        SELECT l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"
+        SELECT -l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"
         FROM "tblARLedger" l WHERE l."ReferenceNo" IS NOT NULL AND NOT l."Void"
           AND l."TransactionTypeID" NOT IN (SELECT t."TransactionTypeID" FROM "tlkpTransactionType" t WHERE trim(t."TransactionTypeCode") IN ('01', '03', '04'))
     )

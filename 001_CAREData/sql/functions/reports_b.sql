@@ -986,7 +986,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J142: the enrollment and attendance register of a month: a row a child and classroom with the mark of each scheduled
--- weekday in the calendar grid (week 1–6, Monday–Friday: P present, E excused absence, A absence), the day of the
+-- weekday in the calendar grid (week 1–6, Monday–Friday, the form's key: 1 present, A excused absence, U unexcused), the day of the
 -- month of each grid cell (Day1–Day42, Sunday first), and the days of enrollment, attendance, absence and best interest
 -- (excused absences) of the month and of the fiscal year before it.
 CREATE OR REPLACE FUNCTION "srptEnrollmentAttendanceRegister"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -1002,7 +1002,7 @@ LANGUAGE sql STABLE AS $$
     WITH m AS (SELECT g, extract(dow FROM date_trunc('month', "criStartDate")) + extract(day FROM g) k
                FROM generate_series(date_trunc('month', "criStartDate"), date_trunc('month', "criStartDate") + interval '1 month' - interval '1 day', interval '1 day') g),
     x AS (SELECT a.*, ((extract(day FROM a.d)::int + extract(dow FROM date_trunc('month', a.d))::int - 1) / 7) + 1 w, extract(dow FROM a.d)::int dow,
-                 CASE WHEN a."Attended" THEN 'P' WHEN a."Excused" THEN 'E' ELSE 'A' END mark
+                 CASE WHEN a."Attended" THEN '1' WHEN a."Excused" THEN 'A' ELSE 'U' END mark
           FROM "rptaAttendanceDays"("criStartDate", "criStopDate", "criDivisionID", 0, "criProviderID", "criClassroomID", "criProgramGroupID",
                                     "criProgramID", "criDataSource"::integer) a
           WHERE "rptbScheduleInProgram"(a."ScheduleID", "criProgramID", "criProgramGroupID")),

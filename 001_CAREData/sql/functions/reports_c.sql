@@ -284,7 +284,8 @@ $$;
 
 -- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
 -- each child scheduled that day (its schedule's days, tlnkScheduleDetailDay) in a classroom (agency-owned centers with
--- ChildCareCenter 1), with a 1 in each half hour from 6:30 to 22:00 that its schedule covers, the classroom's count of
+-- ChildCareCenter 1), with a 1 in each half hour from 6:30 to 22:00 that its schedule covers and no value in the others
+-- (the layouts' subtotals count the values), the classroom's count of
 -- children that day, its maximum enrollment (0 where none was saved), its primary teacher, and (HasService) whether
 -- any child of the classroom is there in that half hour; SortBy 1 orders the children by start time. db.sh drops the
 -- functions first.
@@ -317,7 +318,7 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
                'ProviderName', k."ProviderName", 'ClassroomID', k."ClassroomID", 'ClassName', k."ClassName", 'MaximumEnrollment', k."MaximumEnrollment",
                'CalendarDate', k.d, 'DayDate', to_char(k.d, 'FMDay'), 'SortBy', k."Child", 'ChildCount', count(*) OVER (PARTITION BY k."ClassroomID", k.d),
                'FooterFlag', 0, 'TeacherName', te.n, 'ChildTeacherName', k."Child")
-           || (SELECT jsonb_object_agg(h.n, (k.t1 <= h.t::time AND k.t2 > h.t::time)::int)
+           || (SELECT jsonb_object_agg(h.n, CASE WHEN k.t1 <= h.t::time AND k.t2 > h.t::time THEN 1 END)
                       || jsonb_object_agg('HasService' || h.n, EXISTS (SELECT 1 FROM k k2 WHERE k2."ClassroomID" = k."ClassroomID" AND k2.d = k.d
                                                                      AND k2.t1 <= h.t::time AND k2.t2 > h.t::time)::int) FROM h))).*
     FROM k
@@ -345,7 +346,7 @@ CREATE OR REPLACE FUNCTION "srptHourlyChildCount_SelvaVex_Summary"("criDivisionI
     "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
 RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", (array_agg(to_jsonb(r)))[1] || (SELECT jsonb_object_agg(key, v) FROM (
-               SELECT key, sum(value::int) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
+               SELECT key, coalesce(sum(value::int), 0) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
     FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") r
     GROUP BY r."ProviderName", r."ClassName", r."ClassroomID", r."CalendarDate"
     ORDER BY r."ProviderName", r."ClassName", r."CalendarDate"
@@ -1749,7 +1750,7 @@ LANGUAGE sql STABLE AS $$
     FROM "srptFamilyFeePaymentReceipt"("criFamilyID", "criReceiptID", "criDivisionID", "criTransactionStartDate", "criTransactionStopDate",
                                        "criReferenceNo", "criUserID") r
     LEFT JOIN "tblCashReceiptResult" cr ON cr."CashReceiptID" = r."CashReceiptID" AND cr."FamilyID" = r."FamilyID"
-    LEFT JOIN "tblARLedger" l ON cr."CashReceiptID" IS NULL AND l."LedgerID" = r."CashReceiptID"
+    LEFT JOIN "tblARLedger" l ON cr."CashReceiptID" IS NULL AND l."LedgerID" = -r."CashReceiptID"
     LEFT JOIN "tblProvider" pv ON pv."ProviderID" = coalesce(cr."ProviderID", l."ProviderID")
 $$;
 

@@ -145,7 +145,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Payments into GEARS: each child's payments of the ledger dates and batches, with the family's case number, the
--- child's GEARS client ID, the schedule's start (authorization) and the provider's GAIN number.
+-- child's GEARS client ID, the schedule's start (authorization) and the provider's GAIN number; StartDate and StopDate are
+-- the criteria's ledger (check) dates, which the layout prints as the check date range.
 CREATE OR REPLACE FUNCTION "srptPaymentsIntoGEARS"("criLedgerStartDate" timestamp DEFAULT NULL, "criLedgerStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criBatchIDStart" double precision DEFAULT 0, "criBatchIDStop" double precision DEFAULT 0)
 RETURNS TABLE ("CaseNumber" text, "CID" text, "AuthorizationDate" timestamp, "PaymentDate" timestamp, "AmountPerChild" numeric,
@@ -153,7 +154,7 @@ RETURNS TABLE ("CaseNumber" text, "CID" text, "AuthorizationDate" timestamp, "Pa
 LANGUAGE sql STABLE AS $$
     SELECT f."CaseNumber", c."GEARSClientID", min(sc."StartDate"), coalesce(l."IssueDate", l."LedgerDate"), sum(l."Total"),
            (SELECT g."GAINNumber" FROM "tblProviderGAIN" g WHERE g."ProviderID" = l."ProviderID" ORDER BY g."ProviderGAINID" LIMIT 1),
-           l."ChildID", l."ProviderID", min(l."StartDate"), max(l."StopDate"), l."BatchID"
+           l."ChildID", l."ProviderID", "criLedgerStartDate", "criLedgerStopDate", l."BatchID"
     FROM "tblAPLedger" l
     JOIN "tblChild" c ON c."ChildID" = l."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
