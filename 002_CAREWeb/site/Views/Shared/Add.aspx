@@ -1,7 +1,7 @@
 <%@ Page Title="Add" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Add <%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
-    <form method="post" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>">
+    <form method="post" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>"<% Html.RenderPartial("_FormChecks") %>>
         <%
             ' An Add that renders no record (AddVacationTemplate) shows a blank one of the controller's entity type.
             Dim record = Model

@@ -5,7 +5,7 @@
        Dim values = New RouteValueDictionary(ViewContext.RouteData.Values)
        values("parentId") = If(ViewData("parentId"), values("parentId"))
        If values("id") Is Nothing AndAlso Request.QueryString("id") IsNot Nothing Then values("id") = Request.QueryString("id") %>
-    <form method="post" action="<%= Url.Action("Update", values) %>">
+    <form method="post" action="<%= Url.Action("Update", values) %>"<% Html.RenderPartial("_FormChecks") %>>
         <% Html.RenderPartial("_Fields", Model)
            If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields") %>
         <input type="submit" value="Save" />
