@@ -5,4 +5,6 @@
 PhysicianName <%= Html.TextBox("PhysicianName", Model.PhysicianName) %> PhysicianPhoneNumber <%= Html.TextBox("PhysicianPhoneNumber", Model.PhysicianPhoneNumber) %>
 <input type="submit" value="Save" /></form>
 <p><a href="<%= Url.Action("Add", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildEmergencyContact", New With {.parentId = Model.ID}) %>
+<form data-call method="get" action="<%= Url.Action("CopyCriteria", "ChildEmergencyContact") %>"><%= Html.Hidden("ChildId", Model.ID) %><input type="submit" value="Copy to other children" /></form>
+<form data-call method="get" action="<%= Url.Action("CellPhoneContacts", "ChildEmergencyContact") %>"><%= Html.Hidden("FamilyID", Model.FamilyID) %><input type="submit" value="Family has a cell phone contact" /></form>
 </asp:Content>

@@ -2,7 +2,7 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Child", Model) %>
 <p>Family <%= ViewData("FamilyID") %>: <%= Html.Encode(ViewData("FamilyName")) %></p>
-<form method="post" action="<%= Url.Action("Update", "Child", New With {.id = Model.ID}) %>">
+<form method="post" action="<%= Url.Action("Update", "Child", New With {.id = Model.ID}) %>"<% Html.RenderPartial("_ChildChecks", Model.ID) %>>
     <%= Html.Hidden("FamilyID", Model.FamilyID) %>
     <% Html.RenderPartial("_ChildFields", Model) %>
     <input type="submit" value="Save" />

@@ -7,3 +7,5 @@
 <% Next %>
     <%= Html.ActionLink("Add schedule", "Add", "Schedule", New With {.parentId = Model.ID}, Nothing) %>
 </p>
+<form method="post" action="<%= Url.Action("LookupID", "Child") %>"><label for="LookupChildID">Child ID</label> <input type="text" id="LookupChildID" name="childID" />
+    <span data-fill="<%= Url.Action("LookupName", "Child") %>" data-on="childID" data-get data-with='{"id":"childID"}' data-key="Name"></span> <input type="submit" value="Go to child" /></form>

@@ -9,4 +9,5 @@
 <% Next %>
 <input type="submit" value="Save" />
 </form>
+<form data-call method="get" action="<%= Url.Action("CompanyLookUp", "ChildSchedule") %>"><input type="submit" value="Company look-up" /></form>
 </asp:Content>

@@ -1,0 +1,3 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of Integer)" %>
+<%-- The checks before a child's form saves: its SSN used by a provider, a family or another child (unless the option allows it), and its enrolled date before the family&#39;s first served date. --%>
+ data-checks='[{"url":"<%= Url.Action("CheckForDuplicateSSN", "Child") %>","get":true,"flag":"isDuplicate","allow":"allow","with":{"ChildSSN":"SSN","ChildIDToExclude":"=<%= Model %>"}},{"url":"<%= Url.Action("HandleEnrollmentDatePriorToFamilyServedDate", "Child") %>","get":true,"flag":"option","with":{"EnrolledDate":"FirstEnrolled"},"message":"The enrolled date is before the family&#39;s first served date."}]'

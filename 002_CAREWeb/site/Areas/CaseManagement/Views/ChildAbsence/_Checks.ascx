@@ -1,0 +1,3 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%-- The absence's limits checked before its form saves (ValidateAbsence): best-interest and unexcused days against their maximum options. --%>
+<% Dim id = If(ViewContext.RouteData.Values("childAbsenceID"), "0") %> data-checks='[{"url":"<%= Url.Action("ValidateAbsence") %>","flag":"IsValidBestInterest","ok":true,"allow":"limitBIOpt","with":{"ID":"=<%= id %>"},"message":"The best interest days exceed the maximum."},{"url":"<%= Url.Action("ValidateAbsence") %>","flag":"IsValidUnexcusedDays","ok":true,"with":{"ID":"=<%= id %>"},"message":"The unexcused days exceed the maximum."}]'
