@@ -4,4 +4,5 @@
     <h3>Employment</h3>
     <p><a href="<%= Url.Action("Add", "FamilyEmployment", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilyEmployment", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <form data-call method="get" action="<%= Url.Action("ShowEmployerSearch", "Family", New With {.Area = "CaseManagement"}) %>"><input type="submit" value="Employer search" /></form>
 </asp:Content>

@@ -4,4 +4,6 @@
     <h3>Scanned documents</h3>
     <p><a href="<%= Url.Action("Add", "FamilyLaserficheDocument", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilyLaserficheDocument", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <form method="get" action="<%= Url.Action("ListBySearchQuery", "FamilyLaserficheDocument", New With {.Area = "CaseManagement"}) %>"><%= Html.Hidden("parentId", Model.ID) %>
+        <label>Search <input type="text" name="query" /></label> <input type="submit" value="Search documents" /></form>
 </asp:Content>

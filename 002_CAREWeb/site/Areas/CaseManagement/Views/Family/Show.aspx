@@ -8,12 +8,16 @@
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <%= Html.ValidationSummary() %>
     <% Html.RenderPartial("_ValidationErrors") %>
-    <form method="post" action="<%= Url.Action("Update", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>">
+    <form method="post" action="<%= Url.Action("Update", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>" data-checks='[{"url":"<%= Url.Action("CheckForDuplicateSSN", "Family", New With {.Area = "CaseManagement"}) %>","get":true,"flag":"isDuplicate","with":{"FamilySSN":"PrimarySSN"}}]'>
         <% Html.RenderPartial("_ParentInformation", Model) %>
         <input type="submit" value="Save" />
     </form>
     <form method="post" action="<%= Url.Action("Delete", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>">
         <input type="submit" value="Delete family" />
     </form>
+    <%-- The family's application and notice forms, opened here. --%>
+    <% For Each f In {"MELRATIA9600", "EssentialWorkerApplication", "NineDataElements", "PersonalRights", "FoodProgramApplication"} %>
+    <form data-call method="get" action="<%= Url.Action(f, "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>"><input type="submit" value="<%= f %>" /></form>
+    <% Next %>
     <% End If %>
 </asp:Content>

@@ -9,3 +9,5 @@
         <% Html.RenderPartial("_Fields", Model) %>
         <input type="submit" value="Save" />
     </form>
+    <form data-call method="get" action="<%= Url.Action("CalWORKs_IneligibilityMonthAfterCashAidTerm", "Family", New With {.Area = "CaseManagement"}) %>"><input type="submit" value="Ineligibility months after cash aid term" /></form>
+    <form data-call method="get" action="<%= Url.Action("CheckOnAidCalWorks", "Family", New With {.Area = "CaseManagement"}) %>"><%= Html.Hidden("FamilyID", Model.ID) %><input type="submit" value="On CalWORKs aid" /></form>

@@ -7,3 +7,5 @@
     <%= Html.ActionLink(If(tab = "Show", "Parent information", tab), tab, "Family", New With {.Area = "CaseManagement", .id = Model.ID}, Nothing) %> |
 <% Next %>
 </p>
+<form method="post" action="<%= Url.Action("LookupID", "Family", New With {.Area = "CaseManagement"}) %>"><label for="LookupFamilyID">Family ID</label> <input type="text" id="LookupFamilyID" name="familyID" />
+    <span data-fill="<%= Url.Action("LookupName", "Family", New With {.Area = "CaseManagement"}) %>" data-on="familyID" data-get data-with='{"id":"familyID"}' data-key="name"></span> <input type="submit" value="Go to family" /></form>

@@ -7,14 +7,14 @@
    Dim assessments = CType(ViewContext.Controller, Object).ReturnIncomeAssessments()
    Dim fees = ViewData("FamilyFees"), food = ViewData("FoodProgramEligibility") %>
 <% Html.RenderPartial("_ValidationErrors") %>
-<form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>">
+<form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>"<% If Model.ID > 0 Then %> data-checks='[{"url":"<%= Url.Action("CheckIncomeExceedsMaxPercent") %>","get":true,"flag":"IncomeExcess","with":{"familyIncomeFeeHistoryID":"=<%= Model.ID %>"},"message":"The family&#39;s income exceeds the maximum percent of the state median income."}]'<% End If %>>
     <%= Html.Hidden("FamilyID", familyID) %>
     <%= Html.Hidden("IncomeTotal", If(fees Is Nothing, If(Model.IncomeTotal, 0), fees.IncomeTotal)) %> <%= Html.Hidden("FoodProgramIncomeTotal", If(food Is Nothing, If(Model.FoodProgramIncomeTotal, 0), food.IncomeTotal)) %>
     <%= Html.Hidden("Rank", If(fees Is Nothing, Model.Rank, fees.Rank)) %> <%= Html.Hidden("Percentile", If(fees Is Nothing, Model.Percentile, fees.Percentile)) %>
     <p><label for="IncomeAssessment">Income assessment</label>
        <select name="IncomeAssessment" id="IncomeAssessment"><% For Each a In assessments %><option value="<%= a.ID %>"<%= If(a.ID = CStr(Model.IncomeAssessment), " selected=""selected""", "") %>><%= Html.Encode(a.Text) %></option><% Next %></select></p>
     <p><label for="EffectiveDate">Income effective date</label> <%= Html.TextBox("EffectiveDate", d(Model.EffectiveDate)) %>
-       <label for="FamilyFeeEffectiveDate">Fee effective date</label> <%= Html.TextBox("FamilyFeeEffectiveDate", d(Model.FamilyFeeEffectiveDate)) %>
+       <label for="FamilyFeeEffectiveDate">Fee effective date</label> <%= Html.TextBox("FamilyFeeEffectiveDate", d(Model.FamilyFeeEffectiveDate), New With {.data_fill = Url.Action("RecalculateFamilyFeeEffectiveDate"), .data_on = "EffectiveDate", .data_get = "", .data_key = "newFamilyFeeEffectiveDate", .data_with = "{""IncomeEffectiveDate"":""EffectiveDate""}"}) %>
        <label for="FoodProgramCertDate">Food program cert date</label> <%= Html.TextBox("FoodProgramCertDate", d(Model.FoodProgramCertDate)) %></p>
     <p><label for="Size">Family size</label> <%= Html.TextBox("Size", Model.Size) %>
        <label for="FoodProgramSize">Food program size</label> <%= Html.TextBox("FoodProgramSize", Model.FoodProgramSize) %>

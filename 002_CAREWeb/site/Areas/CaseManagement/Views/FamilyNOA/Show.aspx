@@ -4,6 +4,8 @@
     <h2>Notice of action <%= Model.ID %></h2>
     <form method="post" action="<%= Url.Action("Update", New With {.FamilyNOAID = Model.ID, .familyID = ViewData("FamilyID")}) %>">
         <% Html.RenderPartial("_Fields", Model) %>
+        <p>Appeal date for the notice date: <span data-fill="<%= Url.Action("RecalculateAppealDate") %>" data-on="NOADate" data-get data-key="newAppealDate"></span></p>
+        <p>Templates for the notice's type and actions: <span data-fill="<%= Url.Action("RequeryNOATemplates") %>" data-on="FamilyNOATypeID EffectiveDate Spanish InitialApproval Change Recertification Denied Terminated PaymentChange DelinquentFee Referral Ineligibility ReqRcpt ReqChange Checklist Determination" data-get data-with='{"NOATypeID":"FamilyNOATypeID"}' data-key="docs"></span></p>
         <input type="submit" value="Save" />
     </form>
     <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
@@ -24,5 +26,17 @@
         <a href="<%= Url.Action("DisplayActionForm", New With {.selectedNOATypeID = Model.FamilyNOATypeID, .selectedAction = action, .DALLAFENFormatID = ViewData("DALLAFENFormatID"), .ZENROVEXFormatID = ViewData("GetCDENOAFormat"), .parentID = ViewData("FamilyID"), .familyNOAID = Model.ID, .EffectiveDate = effective}) %>"><%= action %></a>
         <% End If %>
     <% Next %></p>
+    <%-- The notice's other actions, called from here: copy it, the schedules' memo text for its hours text, the providers of a child, the active children,
+         its required and other documents (ST1-10A), and the reminder or case note of a request for documentation. --%>
+    <% Dim ids = New With {.parentID = ViewData("FamilyID"), .id = Model.ID} %>
+    <form data-call method="post" action="<%= Url.Action("CopyNOA", New With {.ID = Model.ID}) %>"><input type="submit" value="Copy notice" /></form>
+    <form data-call method="get" action="<%= Url.Action("CopyScheduleMemoTextToHoursText", New With {.FamilyID = ViewData("FamilyID"), .EffectiveDate = effective}) %>"><input type="submit" value="Schedule memo text for the hours text" /></form>
+    <form data-call method="get" action="<%= Url.Action("ChildProviders") %>"><label>Child ID <input type="text" name="childID" data-required="data-required" /></label> <input type="submit" value="Child's provider" /></form>
+    <form data-call method="get" action="<%= Url.Action("GetActiveChildren", New With {.FamilyID = ViewData("FamilyID")}) %>"><label>Active on <input type="text" name="EffectiveDate" value="<%= effective %>" data-required="data-required" /></label> <input type="submit" value="Active children" /></form>
+    <form data-call method="get" action="<%= Url.Action("RequiredDocuments", ids) %>"><label>Language ID <input type="text" name="languageID" value="2" data-required="data-required" /></label> <input type="submit" value="Required documents" /></form>
+    <form data-call method="get" action="<%= Url.Action("DALLAFEN_TALREVAN_Documents", ids) %>"><select name="docType"><option value="0">Provider</option><option value="1">Participant</option></select> <input type="submit" value="Other documents (ST1-10A)" /></form>
+    <form data-call method="get" action="<%= Url.Action("ProviderDocumentSelector", ids) %>"><input type="submit" value="Provider documents" /></form>
+    <form data-call method="get" action="<%= Url.Action("ParticipantDocumentSelector", ids) %>"><input type="submit" value="Participant documents" /></form>
+    <form data-call method="post" action="<%= Url.Action("GenerateReminder_CaseNotesAtRequestForDoc", New With {.NOAID = Model.ID}) %>"><select name="GenerationTypeID"><option value="1">Review date</option><option value="2">General note</option></select> <input type="submit" value="Request for documentation reminder" /></form>
     <p><%= Html.ActionLink("Back to the notices", "NOA", "Family", New With {.id = ViewData("FamilyID")}, Nothing) %></p>
 </asp:Content>
