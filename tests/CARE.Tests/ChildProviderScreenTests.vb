@@ -53,6 +53,41 @@ Public Class ChildProviderScreenTests
             "(SELECT count(*) FROM ""tblChildAbsence"" WHERE ""ChildID"" = @p0) + (SELECT count(*) FROM ""tlnkChildLOA"" WHERE ""ChildID"" = @p0)", childID)))
     End Sub
 
+    ''' <summary>J003: the child's form checks its SSN against the other children's before it saves, and its tabs look a child's
+    ''' name up by the ID typed to go to it.</summary>
+    <Fact>
+    Public Sub ChildFormChecksTheSSNAndTabsLookTheChildUp()
+        Dim familyID = ChildProviderData.NewFamily(), name = "Kid" & TestData.UniqueText(), ssn = "9" & (Guid.NewGuid().GetHashCode() And &HFFFFFF).ToString("00000000")
+        Dim page = Site.Post("/CaseManagement/Child/Create", ChildProviderData.ChildFields(familyID, name, "01/02/2020").Concat({"SSN", ssn}).ToArray())
+        Dim childID = Regex.Match(page, "<h2>Child (\d+):").Groups(1).Value
+        Dim check = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID), "CheckForDuplicateSSN")
+        Assert.Contains("""isDuplicate"":true", Site.GetPage(check & "?ChildSSN=" & ssn & "&ChildIDToExclude=0"))
+        Assert.Contains("""isDuplicate"":false", Site.GetPage(check & "?ChildSSN=" & ssn & "&ChildIDToExclude=" & childID))
+        Assert.Contains("""Name"":""" & name & " Tester""", Site.GetPage(ChildProviderData.Joined(page, "LookupName") & "?id=" & childID))
+    End Sub
+
+    ''' <summary>J005: an immunization is saved by its code from the child's immunization tab.</summary>
+    <Fact>
+    Public Sub ImmunizationIsSavedFromTheChildsTab()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()), code = TestData.UniqueText()
+        AttendanceFeeData.Execute("INSERT INTO ""tlkpImmunization"" (""ImmunizationCode"", ""Immunization"") VALUES (@p0, 'Test')", code)
+        Dim save = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/Immunization/" & childID), "UpdateImmunization")
+        Assert.Contains("""success"":""true""", Site.Post(save, "ID", "0", "ChildID", childID.ToString(), "ImmunizationCode", code, "ImmunizationDate", "01/02/2026", "ExemptStopDate", "", "ExemptReasonID", "0", "ExemptReasonText", ""))
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlnkChildImmunization"" WHERE ""ChildID"" = @p0", childID)))
+    End Sub
+
+    ''' <summary>J004, J011, J012: a child's page opens its fragments in place: the brothers and sisters to copy its emergency
+    ''' contacts to, the employers to take a company name from, a school's hours.</summary>
+    <Theory>
+    <InlineData("Child/EmergencyContactInfo/{0}", "CopyCriteria", "ChildId={0}", "CopyToOtherChildren")>
+    <InlineData("ChildSchedule/List?childID={0}", "CompanyLookUp", "", "<ul>")>
+    <InlineData("Child/School/{0}", "SchoolHoursPerSchool", "schoolID=0", "School hours (if applicable)")>
+    Public Sub ChildPageOpensItsFragmentsInPlace(page As String, action As String, query As String, answer As String)
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim url = ChildProviderData.Joined(Site.GetPage("/CaseManagement/" & String.Format(page, childID)), action)
+        Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
+    End Sub
+
     ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
     <Fact>
     Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
@@ -71,6 +106,9 @@ Public Class ChildProviderScreenTests
         End Using
         Dim query = "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=" & code
         Assert.Contains("""count"":1", Site.GetPage("/CaseManagement/ChildProgram/NOATemplateCount" & query))
+        Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
+        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
+        Assert.Contains(text, Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/NOATemplateSelection") & query & "&GenerateNOAOption=1"))
         Dim generated = Site.GetPage("/CaseManagement/ChildProgram/GenerateNOA" & query & "&TemplateID=0")
         Dim noaID = CInt(Regex.Match(generated, """NOAID"":(\d+)").Groups(1).Value)
         Using db As New CAREEntities
@@ -327,7 +365,9 @@ Public Class ChildProviderScreenTests
         Dim update = Regex.Match(Site.GetPage(edit), "<form method=""post"" action=""([^""]*)""").Groups(1).Value
         Assert.Contains("1/9/2027", Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/09/2027"))
         Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
-        Dim check = Function(stopDate As String) Site.Post("/CaseManagement/Child/" & childID & "/Absences/ValidateAbsence", "ID", "0", "ChildID", childID.ToString(),
+        Assert.Contains("""Excused"":", Site.Post(ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/Absences/" & childID), "UpdateAbsCounts")))
+        Dim validate = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/" & childID & "/Absences/Add"), "ValidateAbsence")
+        Dim check = Function(stopDate As String) Site.Post(validate, "ID", "0", "ChildID", childID.ToString(),
                                                           "AbsenceTypeID", typeID.ToString(), "StartDate", "01/06/2027", "StopDate", stopDate)
         ChildProviderData.WithOption("MaximumBestInterestDays", "3",
             Sub()
@@ -407,6 +447,9 @@ Public Class ChildProviderScreenTests
         Site.Post(route & "Update/" & scheduleID, fields.Concat({"ProgramID", programID.ToString()}).ToArray())
         Assert.Contains("EditProgram/" & scheduleID & "?ScheduleId=" & scheduleID & "&ProgramID=" & programID & "&", Site.GetPage(route & "List"))
         Assert.Contains("""success"":1", Site.GetPage(route & "UpdateDefaultProgram?ChildID=" & childID & "&ProgramID=" & programID))
+        Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
+        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/GenerateNOAOption_NewProgram") & "?ProgramNew=false"))
+        Assert.Contains("NOA templates: 0", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/NOATemplateSelection") & "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=CHILD&GenerateNOAOption=1"))
         Using db As New CAREEntities
             Assert.Equal(programID, db.Children.Single(Function(c) c.ID = childID).DefaultProgramID.Value)
         End Using
@@ -821,6 +864,13 @@ Friend Module ChildProviderData
                              "IncludeInProjection", "true", "IncludeInFamilyFee", "true", "UpdateChildEnrolledDate", "0")
         Return CInt(Regex.Match(page, "<h2>Schedule (\d+): child " & childID).Groups(1).Value)
     End Function
+    ''' <summary>The address a page gives a control of the action (a form's action, a data-fill, a check's url), as the page calls it.</summary>
+    Function Joined(page As String, action As String) As String
+        Dim found = Regex.Match(page, "(?:action=""|data-fill=""|""url"":"")([^""]*/" & action & "\b[^""]*)""")
+        Assert.True(found.Success, action & " is not on the page")
+        Return Net.WebUtility.HtmlDecode(found.Groups(1).Value)
+    End Function
+
     ''' <summary>Runs the check with the system option set to the value, then puts the option back as it was.</summary>
     Sub WithOption(name As String, value As String, check As Action)
         Dim before As String = Nothing
