@@ -57,7 +57,7 @@ Public Class ChildProviderScreenTests
     ''' name up by the ID typed to go to it.</summary>
     <Fact>
     Public Sub ChildFormChecksTheSSNAndTabsLookTheChildUp()
-        Dim familyID = ChildProviderData.NewFamily(), name = "Kid" & TestData.UniqueText(), ssn = "9" & (Guid.NewGuid().GetHashCode() And &HFFFFFF).ToString("00000000")
+        Dim familyID = ChildProviderData.NewFamily(), name = "Kid" & TestData.UniqueText(), ssn = (100000000 + (Guid.NewGuid().GetHashCode() And &H7FFFFFFF) Mod 500000000).ToString("000-00-0000")
         Dim page = Site.Post("/CaseManagement/Child/Create", ChildProviderData.ChildFields(familyID, name, "01/02/2020").Concat({"SSN", ssn}).ToArray())
         Dim childID = Regex.Match(page, "<h2>Child (\d+):").Groups(1).Value
         Dim check = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID), "CheckForDuplicateSSN")
