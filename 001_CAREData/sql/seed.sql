@@ -427,7 +427,7 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 -- that picks where a family's children's programs are read (0: child programs).
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + row_number() OVER (), n, n, 1, n
-FROM unnest(ARRAY['PrimaryDOB', 'SecondaryDOB', 'PrimarySSN', 'SecondarySSN', 'SSN', 'PrimaryAttendanceCode', 'SecondaryAttendanceCode',
+FROM unnest(ARRAY['PrimaryDOB', 'SecondaryDOB', 'PrimarySSN', 'SecondarySSN', 'PrimaryAttendanceCode', 'SecondaryAttendanceCode',
                   'FamilyLaserficheDocumentForm', 'FamilyFeeForm', 'frmFamilyIncomeFee_FamilyFeeType', 'frmFamilyIncomeFee_FamilyFeeSchedule']) n
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
