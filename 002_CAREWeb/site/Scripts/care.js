@@ -7,12 +7,15 @@
 // 3. Checks: a form, or its submit button, names in data-checks the actions its save depends on, a list of
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
-//    "ok": true where the answer says that all is well, "message": words for when the answer gives none}. They are
+//    "ok": true where the answer says that all is well, "message": words for when the answer gives none, "when": a
+//    field without which the check is not asked}. They are
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
-//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items, a field's
+//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items (or its
+//    options, or pairs of value and text), or its choice from a value, a field's
 //    value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
+// 5. A form that a fragment brought (opened in place) names its own rules in data-rules, checked with the page's.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -213,6 +216,7 @@ var care = (function () {
         (function next() {
             if (i >= checks.length) return go();
             var c = checks[i++];
+            if (c.when && !(fieldValues(form, c.when) || [""])[0]) return next();
             ask(c.url, c.get, form, submitter, c["with"], function (a, status) {
                 if (status >= 400) return show(form, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
                 var v = c.flag && a && typeof a === "object" ? a[c.flag] : a;
@@ -230,9 +234,11 @@ var care = (function () {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
-            if (el.tagName === "SELECT") {
+            if (el.tagName === "SELECT" && typeof v === "string" && /^\s*</.test(v)) el.innerHTML = v;
+            else if (el.tagName === "SELECT" && v !== null && typeof v !== "object") el.value = v;
+            else if (el.tagName === "SELECT") {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
-                (Array.isArray(v) ? v : []).forEach(function (item) {
+                (Array.isArray(v) ? v : v ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
                     var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
                     o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;
@@ -265,7 +271,7 @@ var care = (function () {
         var form = e.target;
         if (e.defaultPrevented) return;
         // A form marked novalidate (a search) is not checked against the rules of the records it finds.
-        var messages = form.noValidate ? [] : check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
+        var messages = form.noValidate ? [] : check((window.careRules || []).concat(JSON.parse(form.getAttribute("data-rules") || "[]")), function (f) { return fieldValues(form, f); }, function (f) {
             return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
         });
         show(form, messages, "errors");
