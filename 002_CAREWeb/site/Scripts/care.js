@@ -8,7 +8,7 @@
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
 //    "ok": true where the answer says that all is well, "message": words for when the answer gives none, "when": a
-//    field without which the check is not asked}. They are
+//    field without which the check is not asked, "says": the key of the answer that holds its message}. They are
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
@@ -206,7 +206,7 @@ var care = (function () {
 
     function words(a, c) {
         var m = typeof a === "string" && !/^(true|false|-?[\d.]+)$/i.test(trim(a)) ? a
-            : a && typeof a === "object" ? [a.message, a.Message, a.msg, a.strMsg, a.error].filter(function (x) { return typeof x === "string" && trim(x); })[0] : "";
+            : a && typeof a === "object" ? [a[c.says], a.message, a.Message, a.msg, a.strMsg, a.error].filter(function (x) { return typeof x === "string" && trim(x); })[0] : "";
         return trim(String((m && !/<html/i.test(m) ? m : "") || c.message || "Not allowed.").replace(/<br\s*\/?>/gi, " ").replace(/<[^>]*>/g, ""));
     }
 
