@@ -1,7 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.TimeSheetEntry_subAttendance_Item)" %>
 <% If ViewData("Error") IsNot Nothing Then %><p class="notice"><%= Html.Encode(ViewData("Error")) %></p><% End If %>
 <% Dim editing = Model.AttendanceHistoryDetailID.HasValue %>
-<form data-call method="post" action="<%= Url.Action(If(editing, "UpdateAttendance", "CreateAttendance")) %>">
+<form data-call method="post" action="<%= Url.Action(If(editing, "UpdateAttendance", "CreateAttendance")) %>" <% Html.RenderPartial("_FormRules") %>>
     <% For Each key In {"ChildID", "ProviderID", "StartDate", "StopDate"} %><input type="hidden" name="<%= key %>" value="<%= Html.AttributeEncode(ViewData(key)) %>" /><% Next %>
     <input type="hidden" name="AttendanceID" value="<%= Model.AttendanceID %>" /><input type="hidden" name="AttendanceDetailID" value="<%= Model.AttendanceHistoryDetailID %>" />
     <label>Date <input type="text" name="AttendanceDate" value="<%= Model.AttendanceDate.ToShortDateString() %>" /></label>

@@ -8,25 +8,45 @@
        Dim filter = If(ViewData("View") = 1, "ProviderID_filter", "ProviderID")
        Dim fields = Sub(provider As String) %>
         <input type="hidden" name="View" value="<%= ViewData("View") %>" />
-        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" /></label>
-        <label>Provider ID <input type="text" name="<%= provider %>" /></label>
-        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
-        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+        <% ' Where the form has an attendance sheet's number, the sheet fills in its child, provider and dates.
+           Dim sheet = Function(key As String) String.Format("data-fill=""{0}"" data-get data-on=""attendanceSheetID"" data-key=""{1}""", Url.Action("SetAttendanceSheetID"), key) %>
+        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" <%= sheet("childID") %> /></label>
+        <span class="child-name" data-fill="<%= Url.Action("PopulateChildName") %>" data-on="ChildID StartDate StopDate" data-key="name"></span>
+        <label>Provider ID <input type="text" name="<%= provider %>" <%= sheet("providerID") %> /></label>
+        <label>Child's providers <select data-fill="<%= Url.Action("PopulateProviderList") %>" data-on="ChildID StartDate StopDate"></select></label>
+        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" <%= sheet("startDate") %> /></label>
+        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" <%= sheet("stopDate") %> /></label>
     <% End Sub %>
-    <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields("ProviderID") %><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields("ProviderID") %>
+        <label>Attendance sheet <input type="text" name="attendanceSheetID" /></label><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% fields("ProviderID") %><input type="submit" value="Payment alerts" /></form>
+    <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
+    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
+    <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID") %><input type="submit" value="Attendance listing" /></form>
+    <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID") %>
-        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
+        <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
-    <form method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
+    <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter) %><input type="submit" value="Check for duplicates" /></form>
-    <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>">
+    <% ' Before a submission: the queue is not being posted, no later payment stops it, and the total is within the monthly RMR
+       ' (the totals and the option filled in when the child, provider or dates change).
+       Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
+           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "A later payment for this child and provider prevents this one."},
+           New With {.url = Url.Action("CompareTotalToRMR"), .[get] = True, .flag = "valid", .ok = True, .[when] = "ChildID", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The total is over the monthly RMR."}} %>
+    <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>" data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
         <% fields(filter) %>
+        <input type="hidden" name="intRMRExcess" value="0" data-fill="<%= Url.Action("RMRExcessOption") %>" data-get data-on="ChildID" data-key="option" />
+        <input type="hidden" name="curTotal" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID <%= filter %> StartDate StopDate" data-with='{"providerID":"<%= filter %>"}' data-key="curTotalRegular" />
+        <input type="hidden" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID <%= filter %> StartDate StopDate" data-with='{"providerID":"<%= filter %>"}' data-key="curRMRRegular" />
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <label>Notes <input type="text" name="Notes" /></label>
         <input type="submit" value="Submit" />
     </form>
+    <form method="post" action="<%= Url.Action("AuthorizeDuplicateSubmission") %>"><% fields(filter) %>
+        <label>Control number <input type="text" name="ControlNumber" /></label><input type="submit" value="Authorize a duplicate submission" /></form>
     <% If ViewData("View") = 2 Then %>
     <h3>Several children</h3>
     <% Dim list = Sub() %>
@@ -41,7 +61,7 @@
     <form data-call method="post" action="<%= Url.Action("CalculatePayment_Multiple") %>"><% list() %>
         <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2">Attendance</option></select></label>
         <input type="submit" value="Calculate" /></form>
-    <form method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
     <% End If %>
     <p><%= Html.ActionLink("Clear", "Clear") %> | <%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
 </asp:Content>

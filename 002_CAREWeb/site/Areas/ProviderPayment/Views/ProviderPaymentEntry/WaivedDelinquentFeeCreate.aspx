@@ -8,4 +8,12 @@
         <% Next %>
         <input type="submit" value="Create" />
     </form>
+    <h3>A waived or delinquent fee line</h3>
+    <form data-call method="post" action="<%= Url.Action("UpdateWaivedDelinquentFee") %>">
+        <label>Line <input type="text" name="id" /></label> <label>Care time <input type="text" name="CareTimeID" /></label> <label>Rate type <input type="text" name="RateTypeID" /></label>
+        <label>Amount <input type="text" name="Amount" /></label>
+        <label>Waived or delinquent <select name="WaivedDelinquentFee"><option value="1">Waived</option><option value="2">Delinquent</option></select></label>
+        <input type="submit" value="Update" />
+    </form>
+    <form data-call method="post" action="<%= Url.Action("DeleteWaivedDelinquentFee") %>"><label>Line <input type="text" name="id" /></label><input type="submit" value="Delete" /></form>
 </asp:Content>

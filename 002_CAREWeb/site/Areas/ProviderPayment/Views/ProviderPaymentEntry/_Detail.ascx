@@ -8,7 +8,8 @@
         <td><%= item.ProgramID %></td><td><%= item.ScheduleID %></td><td><%= CDate(item.StartDate).ToShortDateString() %></td><td><%= CDate(item.StopDate).ToShortDateString() %></td>
         <td><%= item.PaymentTypeID %></td><td><%= item.RateTypeID %></td><td><%= item.CareTimeID %></td>
         <td class="rate"><%= String.Format("{0:N2}", item.Rate) %></td><td class="units"><%= item.Units %></td><td class="total"><%= String.Format("{0:N2}", item.Total) %></td>
-        <td><%= If(TypeOf item Is CAREData.ProviderPaymentEntry AndAlso item.RMRCapped, "Yes", "No") %></td><td><%= Html.Encode(If(TypeOf item Is CAREData.ProviderPaymentEntry, item.Notes, item.PayWho)) %> <%= Html.ActionLink("Edit", "EditDetail", New With {.id = item.ID}) %></td>
+        <td><%= If(TypeOf item Is CAREData.ProviderPaymentEntry AndAlso item.RMRCapped, "Yes", "No") %></td><td><%= Html.Encode(If(TypeOf item Is CAREData.ProviderPaymentEntry, item.Notes, item.PayWho)) %> <form data-call method="get" action="<%= Url.Action("EditDetail") %>"><input type="hidden" name="id" value="<%= item.ID %>" /><input type="submit" value="Edit" /></form></td>
     </tr>
     <% Next %>
 </table>
+<% If ViewData("CalcScheduleIDs") <> "" Then %><form data-call method="get" action="<%= Url.Action("ScheduleNOACert") %>"><input type="hidden" name="ScheduleIDs" value="<%= ViewData("CalcScheduleIDs") %>" /><input type="submit" value="Schedules' NOA certificates" /></form><% End If %>

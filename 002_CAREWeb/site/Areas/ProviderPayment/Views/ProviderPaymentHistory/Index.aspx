@@ -29,14 +29,28 @@
             <label>Sort by <select name="SortBy"><option value="0">Voucher</option><option value="1">Payee</option><option value="2">Child</option><option value="4">Control number</option></select></label>
         </p>
     <% End Sub %>
-    <form method="get" action="<%= Url.Action("ShowSummary") %>"><% criteria() %><input type="submit" value="Search" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowSummary") %>"><% criteria() %><input type="submit" value="Search" /></form>
+    <h3>Batch and voucher numbers</h3>
+    <form data-call method="get" action="<%= Url.Action("DisplayVoucherNumberList") %>">
+        <label>Data <select name="dataSource"><option value="1">Current</option><option value="2">Archive</option></select></label>
+        <label>Batches <select name="batchIDFrom" data-fill="<%= Url.Action("BatchNumberList") %>" data-get data-on="dataSource" data-key="batchList"><option value=""></option></select></label>
+        <label>to <input type="text" name="batchIDTo" /></label>
+        <label>Vouchers <select data-fill="<%= Url.Action("VoucherNumberList") %>" data-get data-on="batchIDFrom batchIDTo" data-key="voucherList"></select></label>
+        <input type="submit" value="Voucher numbers" />
+    </form>
     <h3>Export</h3>
-    <form method="get" action="<%= Url.Action("ShowExportForm") %>"><% criteria() %><input type="submit" value="Export" /></form>
+    <% ' Exporting, transferring and posting garnishments are for the divisions the user may edit. 
+       Dim division = "{""url"":""" & Url.Action("ValidateDivision") & """}" %>
+    <form method="get" action="<%= Url.Action("ShowExportForm") %>" data-checks="<%= Html.AttributeEncode("[" & division & "]") %>"><% criteria() %><input type="submit" value="Export" /></form>
+    <h3>Garnishments</h3>
+    <form data-call method="post" action="<%= Url.Action("PostGarnishment") %>" data-checks="<%= Html.AttributeEncode("[" & division & ",{""url"":""" & Url.Action("CheckDuplicateGarnishment") & """,""flag"":""duplicate"",""message"":""Garnishments were already posted for these payments.""}]") %>"><% criteria() %><input type="submit" value="Post garnishments" /></form>
     <% If ViewData("VoucherFundingSourceTransferOption") Then %>
     <h3>Funding source transfer</h3>
-    <form method="post" action="<%= Url.Action("FundingSourceTransfer") %>"><% criteria() %><input type="submit" value="List payments to transfer" /></form>
+    <form method="post" action="<%= Url.Action("FundingSourceTransfer") %>" data-checks="<%= Html.AttributeEncode("[" & division & "]") %>"><% criteria() %><input type="submit" value="List payments to transfer" /></form>
     <% End If %>
     <p><% If ViewData("CheckWritingOption") Then %><%= Html.ActionLink("Print checks", "PrintCheck") %> | <% End If %>
        <%= Html.ActionLink("Print vouchers", "ShowCriteriaForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %>
        <% If ViewData("GEARSExportOption") Then %> | <%= Html.ActionLink("GEARS export", "ShowExportGEARForm") %><% End If %></p>
+    <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Voucher print form" /></form>
+    <form data-call method="post" action="<%= Url.Action("ReleaseLockPayment") %>"><input type="submit" value="Release the payment history lock" /></form>
 </asp:Content>

@@ -18,5 +18,7 @@
 <p>Debit <%= String.Format("{0:N2}", ViewData("Debit")) %>, credit <%= String.Format("{0:N2}", ViewData("Credit")) %>,
    total <span id="GrandTotal"><%= String.Format("{0:N2}", ViewData("GrandTotal")) %></span>; page <%= Model.PageIndex %> of <%= Model.TotalPages %>.</p>
 <% If Model.HasNextPage Then %>
-<p><%= Html.ActionLink("Next page", Model.NavigationAction, Model.NavigationController, New RouteValueDictionary(Model.NavigationRouteValues) From {{"Page", Model.PageIndex + 1}}, Nothing) %></p>
+<form data-call method="get" action="<%= Url.Action(Model.NavigationAction, Model.NavigationController) %>">
+    <% For Each v In New RouteValueDictionary(Model.NavigationRouteValues) From {{"Page", Model.PageIndex + 1}} %><input type="hidden" name="<%= v.Key %>" value="<%= Html.AttributeEncode(v.Value) %>" /><% Next %>
+    <input type="submit" value="Next page" /></form>
 <% End If %>

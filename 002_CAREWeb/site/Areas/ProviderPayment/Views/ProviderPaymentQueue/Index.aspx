@@ -6,6 +6,8 @@
     <% End If %>
     <form data-call method="post" action="<%= Url.Action("AddPPQLock") %>"><input type="submit" value="Lock queue" /></form>
     <form data-call method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form>
+    <form data-call method="post" action="<%= Url.Action("ReleaseLockPayment") %>"><input type="submit" value="Release the payment lock" /></form>
+    <form data-call method="get" action="<%= Url.Action("ApplyFilterOption") %>"><input type="submit" value="Filter option" /></form>
     <% Dim criteria = Sub(withVoucherDate As Boolean) %>
         <p>
             <label>Division <input type="text" name="divisionID" value="0" /></label>
@@ -38,6 +40,11 @@
     <form data-call method="get" action="<%= Url.Action("ShowDetail") %>">
         <% criteria(False) %>
         <input type="submit" value="Show" />
+    </form>
+    <form data-call method="post" action="<%= Url.Action("HoldSelected") %>">
+        <label>Queue IDs (comma-separated) <input type="text" name="SelectedItems" /></label>
+        <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
+        <input type="submit" value="Hold selected" />
     </form>
     <h3>Check for duplicates and post to vouchers</h3>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
