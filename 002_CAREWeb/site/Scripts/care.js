@@ -8,7 +8,7 @@
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
 //    "ok": true where the answer says that all is well, "message": words for when the answer gives none, "when": a
-//    field without which the check is not asked, "says": the key of the answer that holds its message}. They are
+//    field without which (empty or 0) the check is not asked, "says": the key of the answer that holds its message}. They are
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
@@ -216,7 +216,7 @@ var care = (function () {
         (function next() {
             if (i >= checks.length) return go();
             var c = checks[i++];
-            if (c.when && !(fieldValues(form, c.when) || [""])[0]) return next();
+            if (c.when && /^0?$/.test((fieldValues(form, c.when) || [""])[0])) return next();
             ask(c.url, c.get, form, submitter, c["with"], function (a, status) {
                 if (status >= 400) return show(form, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
                 var v = c.flag && a && typeof a === "object" ? a[c.flag] : a;
