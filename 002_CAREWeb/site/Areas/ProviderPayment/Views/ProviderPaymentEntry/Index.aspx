@@ -21,30 +21,34 @@
         <label>Attendance sheet <input type="text" name="attendanceSheetID" /></label><input type="submit" value="Show payments" /></form>
     <form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% fields("ProviderID") %><input type="submit" value="Payment alerts" /></form>
     <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
-    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
+    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
     <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID") %><input type="submit" value="Attendance listing" /></form>
     <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID") %>
+        Absences <span class="absences" data-fill="<%= Url.Action("PopulateAbsCount") %>" data-on="ChildID StartDate StopDate"></span>
         <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
     <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter) %><input type="submit" value="Check for duplicates" /></form>
-    <% ' Before a submission: the queue is not being posted, no later payment stops it, and the total is within the monthly RMR
-       ' (the totals and the option filled in when the child, provider or dates change).
+    <% ' Before a submission: the queue is not being posted, and no later payment stops this one.
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
-           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "A later payment for this child and provider prevents this one."},
-           New With {.url = Url.Action("CompareTotalToRMR"), .[get] = True, .flag = "valid", .ok = True, .[when] = "ChildID", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The total is over the monthly RMR."}} %>
+           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "A later payment for this child and provider prevents this one."}} %>
     <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>" data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
         <% fields(filter) %>
-        <input type="hidden" name="intRMRExcess" value="0" data-fill="<%= Url.Action("RMRExcessOption") %>" data-get data-on="ChildID" data-key="option" />
-        <input type="hidden" name="curTotal" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID <%= filter %> StartDate StopDate" data-with='{"providerID":"<%= filter %>"}' data-key="curTotalRegular" />
-        <input type="hidden" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID <%= filter %> StartDate StopDate" data-with='{"providerID":"<%= filter %>"}' data-key="curRMRRegular" />
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <label>Notes <input type="text" name="Notes" /></label>
         <input type="submit" value="Submit" />
     </form>
+    <% ' The month's total against the monthly RMR (the option and both amounts filled in when the child, provider or dates change);
+       ' where the total is over it, the month's RMR is recorded. %>
+    <form data-call method="get" action="<%= Url.Action("CompareTotalToRMR") %>"><% fields("ProviderID") %>
+        <label>RMR excess option <input type="text" name="intRMRExcess" value="0" readonly="readonly" data-fill="<%= Url.Action("RMRExcessOption") %>" data-get data-on="ChildID" data-key="option" /></label>
+        <label>Total <input type="text" name="curTotal" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curTotalRegular" /></label>
+        <label>Monthly RMR <input type="text" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curRMRRegular" /></label>
+        <label><input type="checkbox" name="MonthlyRMR" value="true" /> Monthly RMR</label>
+        <input type="submit" value="Compare the total with the monthly RMR" /></form>
     <form method="post" action="<%= Url.Action("AuthorizeDuplicateSubmission") %>"><% fields(filter) %>
         <label>Control number <input type="text" name="ControlNumber" /></label><input type="submit" value="Authorize a duplicate submission" /></form>
     <% If ViewData("View") = 2 Then %>
