@@ -235,7 +235,7 @@ var care = (function () {
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
             if (el.tagName === "SELECT" && typeof v === "string" && /^\s*</.test(v)) el.innerHTML = v;
-            else if (el.tagName === "SELECT" && v !== null && typeof v !== "object") el.value = v;
+            else if (el.tagName === "SELECT" && v !== null && typeof v !== "object") { if ([].some.call(el.options, function (o) { return o.value === String(v); })) el.value = v; }
             else if (el.tagName === "SELECT") {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
                 (Array.isArray(v) ? v : v ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
