@@ -10,7 +10,7 @@
     <input type="hidden" name="ChildID" value="<%= Model.ChildID %>" /><input type="hidden" name="ProviderID" value="<%= Model.ProviderID %>" />
     <label>Start date <input type="text" name="StartDate" value="<%= Model.StartDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StartDate", "") %> /></label>
     <label>Stop date <input type="text" name="StopDate" value="<%= Model.StopDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StopDate", "") %> /></label>
-    <label>Program <select name="ProgramID" <%= ask("ChildPrograms", "StartDate StopDate", "programs", " data-get data-with='{""includeBlank"":""=true""}'") %>><%= options(If(ViewData("Programs"), New List(Of CAREData.Program)), Model.ProgramID) %></select></label>
+    <label>Program <select name="ProgramID"><%= options(If(ViewData("Programs"), New List(Of CAREData.Program)), Model.ProgramID) %></select></label>
     <label>Schedule <%= Html.DropDownList("ScheduleID", CType(ViewData("Schedules_Display"), IEnumerable(Of SelectListItem)), "", New With {.data_fill = Url.Action("PopulateSchedule"), .data_on = "StartDate StopDate", .data_key = "schedList"}) %></label>
     <label>Schedule detail <%= Html.DropDownList("ScheduleDetailID", CType(ViewData("ScheduleDetails_Display"), IEnumerable(Of SelectListItem)), "", New With {.data_fill = Url.Action("PopulateScheduleDetailList"), .data_on = "ScheduleID"}) %></label>
     <label>Payment type <select name="PaymentTypeID"><%= options(ViewData("PaymentTypes"), Model.PaymentTypeID) %></select></label>
