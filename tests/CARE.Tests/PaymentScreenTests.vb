@@ -48,6 +48,25 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
+    ''' <summary>J088: a new payment line opens in place (a fragment) with its rules, and its save is checked against the RMR.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntryOpensANewLineInPlaceWithItsRulesAndTheRMRCheck()
+        Dim c = PaymentCase.Create()
+        Dim newLine = Attribute(Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"), "<form data-call method=""get"" action=""([^""]*NewDetail)""")
+        Dim line = Site.GetPage(newLine & $"?View=0&ChildID={c.Child}&ProviderID={c.Provider}&{October}")
+        Assert.DoesNotContain("<html", line)
+        Assert.Contains("""Kind"":""ValidateCurrency"",""Field"":""Rate""", Attribute(line, "data-rules=""([^""]*)"""))
+        ' A full-time day at 75 is over the RMR of 45 (or, where another row's age bracket comes first, no RMR is found): the check refuses
+        ' it with the controller's message.
+        Dim rmr = Attribute(Attribute(line, "data-checks=""([^""]*)"""), """url"":""([^""]*ValidateRMR)""")
+        Dim ids = PaymentCase.Scalar($"SELECT concat_ws(',', t.""PaymentTypeID"", r.""RateTypeID"", c.""CareTimeID"") FROM ""tlkpPaymentType"" t, ""tlkpRateType"" r, ""tlkpCareTime"" c
+            WHERE t.""PaymentType"" = 'T{c.Tag}' AND r.""RateType"" = 'Daily' AND c.""CareTime"" = 'Full time'").ToString().Split(","c)
+        Dim answer = Site.Post(rmr, "ChildID", c.Child, "ProviderID", c.Provider, "StartDate", "10/1/2026", "StopDate", "10/31/2026", "ProgramID", c.Program, "ScheduleID", c.Schedule,
+                               "PaymentTypeID", ids(0), "RateTypeID", ids(1), "CareTimeID", ids(2), "Rate", "75", "EveningWeekendPercent", "0")
+        Assert.Contains("""RMRValid"":""False""", answer)
+        Assert.Contains("""RMRMsg"":""The ", answer)
+    End Sub
+
     <Fact>
     Public Sub FixedPaymentEntryCalculatesAndSubmitsAMonthlyPayment()
         Dim c = PaymentCase.Create()
@@ -60,6 +79,18 @@ Public Class PaymentScreenTests
         Assert.Contains("Submitted under control number FX" & c.Child, Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/SubmitPayments", entry & "&ControlNumber=FX" & c.Child))
         Assert.Equal(200D, CDec(PaymentCase.Scalar($"SELECT ""Total"" FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""ScheduleID"" IS NULL")))
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/CheckDuplicatePayment", entry))
+    End Sub
+
+    ''' <summary>J087: the date inputs carry the ids that the date rules name, and the child's division is checked before a calculation.</summary>
+    <Fact>
+    Public Sub FixedPaymentEntryDatesMeetTheirRulesAndTheDivisionIsChecked()
+        Dim c = PaymentCase.Create()
+        Dim page = Site.GetPage(Area & "FixedPaymentEntry")
+        Assert.Contains("""Kind"":""ValidateDate"",""Field"":""StartDate_filter""", page)
+        Assert.Contains("name=""StartDate"" id=""StartDate_filter""", page)
+        Dim division = Attribute(Attribute(page, "CalculatePayment"" data-checks=""([^""]*)"""), """url"":""([^""]*)""")
+        Assert.Contains("""isValid"":true", Site.GetPage(division & "?childID=" & c.Child))
+        Assert.Contains("Provider T" & c.Tag, Site.GetPage(Attribute(page, "data-fill=""([^""]*PopulateProviderName)""") & "?providerID=" & c.Provider))
     End Sub
 
     <Fact>
@@ -95,6 +126,18 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
+    ''' <summary>J090: the queue's items held by their queue IDs.</summary>
+    <Fact>
+    Public Sub QueueHoldsTheSelectedItems()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        Dim criteria = $"divisionID=0&childID={c.Child}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"
+        Dim items = Attribute(Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria), "name=""Items"" value=""([^""]*)""")
+        Dim hold = Attribute(Site.GetPage(Area & "ProviderPaymentQueue"), "<form data-call method=""post"" action=""([^""]*HoldSelected)""")
+        Assert.Contains("""result"":true", Site.Post(hold, "SelectedItems", items, "hold", "true"))
+        Assert.DoesNotContain("<span id=""TotalOnHold"">0.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
+    End Sub
+
     <Fact>
     Public Sub HistoryFindsTheVoucherExportsItToTheFileAndVoidsIt()
         Dim c = PaymentCase.Create()
@@ -121,6 +164,19 @@ Public Class PaymentScreenTests
 
         Site.Post(Area & "ProviderPaymentHistory/Void", "batchID", c.Batch, "voucherID", c.Voucher, "setVoid", "True", "dataSource", "1")
         Assert.Equal(2, CountOf(Site.GetPage(Area & "ProviderPaymentHistory/ShowSummary?" & criteria.Replace("Void=0", "Void=1")), "class=""voucher-row"""))
+    End Sub
+
+    ''' <summary>J089: the search opens in place (a fragment), and the batch list is filled from the batch numbers.</summary>
+    <Fact>
+    Public Sub HistorySearchOpensInPlaceAndListsTheBatches()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        Dim page = Site.GetPage(Area & "ProviderPaymentHistory")
+        Dim summary = Site.GetPage(Attribute(page, "<form data-call method=""get"" action=""([^""]*ShowSummary)""") & $"?DivisionID=0&ChildID={c.Child}&ProgramID=0&ProviderCategory=0&MethodOfPayment=0&Void=0&Exported=0&ExportedForDirectDeposit=0&Payee=2&FixedPayments=2&DisplayPreviouslyPrintedChecks=0&DataSource=1&VoucherDateFrom=12/1/2026&VoucherDateTo=12/31/2026")
+        Assert.DoesNotContain("<html", summary)
+        Assert.Equal(2, CountOf(summary, "class=""voucher-row"""))
+        Assert.Contains($"""{c.Batch}"":""{c.Batch}""", Site.GetPage(Attribute(page, "data-fill=""([^""]*BatchNumberList)""") & "?dataSource=1"))
     End Sub
 
     ''' <summary>J089: the funding source transfer lists the payments that the history's criteria find, and its form
@@ -211,6 +267,11 @@ Public Class PaymentScreenTests
     Private Shared Function FormFields(form As String) As String
         Return String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).
                                   Select(Function(m) m.Groups(1).Value & "=" & Uri.EscapeDataString(Net.WebUtility.HtmlDecode(m.Groups(2).Value))))
+    End Function
+
+    ''' <summary>The first group of a pattern in a page, its entities decoded (an address, or the JSON of an attribute).</summary>
+    Private Shared Function Attribute(page As String, pattern As String) As String
+        Return Net.WebUtility.HtmlDecode(Text.RegularExpressions.Regex.Match(page, pattern).Groups(1).Value)
     End Function
 
     Private Shared Function CountOf(text As String, part As String) As Integer
