@@ -32,9 +32,9 @@
     </form>
     <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter) %><input type="submit" value="Check for duplicates" /></form>
-    <% ' Before a submission: the queue is not being posted, and no later payment stops this one.
+    <% ' Before a submission: the queue is not being posted, and the child's program group allows a payment for the month.
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
-           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "A later payment for this child and provider prevents this one."}} %>
+           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The child's program group does not allow a payment for this month yet."}} %>
     <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>" data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
         <% fields(filter) %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
