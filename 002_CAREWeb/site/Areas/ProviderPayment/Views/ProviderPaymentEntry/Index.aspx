@@ -23,7 +23,9 @@
     <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
     <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
     <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID") %><input type="submit" value="Attendance listing" /></form>
+    <% If ViewData("PPEntryWaivedDelinquentFeeRights") IsNot Nothing AndAlso ViewData("PPEntryWaivedDelinquentFeeRights").CanView Then %>
     <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
+    <% End If %>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID") %>
         Absences <span class="absences" data-fill="<%= Url.Action("PopulateAbsCount") %>" data-on="ChildID StartDate StopDate"></span>
