@@ -7,12 +7,16 @@
 // 3. Checks: a form, or its submit button, names in data-checks the actions its save depends on, a list of
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
-//    "ok": true where the answer says that all is well, "message": words for when the answer gives none}. They are
+//    "ok": true where the answer says that all is well, "message": words for when the answer gives none, "when": a
+//    field without which (empty or 0) the check is not asked, "says": the key of the answer that holds its message}. They are
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
 //    of its form that data-on names (space-separated) changes: a list's (or datalist's) choices from the answer's items
-//    (or a dictionary's keys and values; options it writes are put in as they are), a field's value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
+//    (or a dictionary's keys and values, or pairs of value and text; options it writes are put in as they are), or its
+//    choice from a value, a field's value or a block's content from the answer, or from its key data-key. data-get,
+//    data-with as for checks.
+// 5. A form that a fragment brought (opened in place) names its own rules in data-rules, checked with the page's.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -203,7 +207,7 @@ var care = (function () {
 
     function words(a, c) {
         var m = typeof a === "string" && !/^(true|false|-?[\d.]+)$/i.test(trim(a)) ? a
-            : a && typeof a === "object" ? [a.message, a.Message, a.msg, a.strMsg, a.error].filter(function (x) { return typeof x === "string" && trim(x); })[0] : "";
+            : a && typeof a === "object" ? [a[c.says], a.message, a.Message, a.msg, a.strMsg, a.error].filter(function (x) { return typeof x === "string" && trim(x); })[0] : "";
         return trim(String((m && !/<html/i.test(m) ? m : "") || c.message || "Not allowed.").replace(/<br\s*\/?>/gi, " ").replace(/<[^>]*>/g, ""));
     }
 
@@ -213,6 +217,7 @@ var care = (function () {
         (function next() {
             if (i >= checks.length) return go();
             var c = checks[i++];
+            if (c.when && /^0?$/.test((fieldValues(form, c.when) || [""])[0])) return next();
             ask(c.url, c.get, form, submitter, c["with"], function (a, status) {
                 if (status >= 400) return show(form, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
                 var v = c.flag && a && typeof a === "object" ? a[c.flag] : a;
@@ -230,7 +235,8 @@ var care = (function () {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
-            if (/^(SELECT|DATALIST)$/.test(el.tagName) && !(typeof v === "string" && /^\s*</.test(v))) {
+            if (el.tagName === "SELECT" && v !== null && v !== undefined && typeof v !== "object" && !/^\s*</.test(String(v))) { if ([].some.call(el.options, function (o) { return o.value === String(v); })) el.value = v; }
+            else if (/^(SELECT|DATALIST)$/.test(el.tagName) && !(typeof v === "string" && /^\s*</.test(v))) {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
                 (Array.isArray(v) ? v : v && typeof v === "object" ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
@@ -265,7 +271,7 @@ var care = (function () {
         var form = e.target;
         if (e.defaultPrevented) return;
         // A form marked novalidate (a search) is not checked against the rules of the records it finds.
-        var messages = form.noValidate ? [] : check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
+        var messages = form.noValidate ? [] : check((window.careRules || []).concat(JSON.parse(form.getAttribute("data-rules") || "[]")), function (f) { return fieldValues(form, f); }, function (f) {
             return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
         });
         show(form, messages, "errors");

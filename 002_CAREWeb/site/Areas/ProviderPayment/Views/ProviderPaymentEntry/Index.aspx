@@ -8,25 +8,51 @@
        Dim filter = If(ViewData("View") = 1, "ProviderID_filter", "ProviderID")
        Dim fields = Sub(provider As String) %>
         <input type="hidden" name="View" value="<%= ViewData("View") %>" />
-        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" /></label>
-        <label>Provider ID <input type="text" name="<%= provider %>" /></label>
-        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
-        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+        <% ' Where the form has an attendance sheet's number, the sheet fills in its child, provider and dates.
+           Dim sheet = Function(key As String) String.Format("data-fill=""{0}"" data-get data-on=""attendanceSheetID"" data-key=""{1}""", Url.Action("SetAttendanceSheetID"), key) %>
+        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" <%= sheet("childID") %> /></label>
+        <span class="child-name" data-fill="<%= Url.Action("PopulateChildName") %>" data-on="ChildID StartDate StopDate" data-key="name"></span>
+        <label>Provider ID <input type="text" name="<%= provider %>" <%= sheet("providerID") %> /></label>
+        <label>Child's providers <select data-fill="<%= Url.Action("PopulateProviderList") %>" data-on="ChildID StartDate StopDate"></select></label>
+        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" <%= sheet("startDate") %> /></label>
+        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" <%= sheet("stopDate") %> /></label>
     <% End Sub %>
-    <form method="get" action="<%= Url.Action("ShowDetail") %>"><% fields("ProviderID") %><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields("ProviderID") %>
+        <label>Attendance sheet <input type="text" name="attendanceSheetID" /></label><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% fields("ProviderID") %><input type="submit" value="Payment alerts" /></form>
+    <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
+    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
+    <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID") %><input type="submit" value="Attendance listing" /></form>
+    <% If ViewData("PPEntryWaivedDelinquentFeeRights") IsNot Nothing AndAlso ViewData("PPEntryWaivedDelinquentFeeRights").CanView Then %>
+    <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
+    <% End If %>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID") %>
-        <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
+        Absences <span class="absences" data-fill="<%= Url.Action("PopulateAbsCount") %>" data-on="ChildID StartDate StopDate"></span>
+        <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
-    <form method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
+    <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter) %><input type="submit" value="Check for duplicates" /></form>
-    <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>">
+    <% ' Before a submission: the queue is not being posted, and the child's program group allows a payment for the month.
+       Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
+           New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The child's program group does not allow a payment for this month yet."}} %>
+    <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>" data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
         <% fields(filter) %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <label>Notes <input type="text" name="Notes" /></label>
         <input type="submit" value="Submit" />
     </form>
+    <% ' The month's total against the monthly RMR (the option and both amounts filled in when the child, provider or dates change);
+       ' where the total is over it, the month's RMR is recorded. %>
+    <form data-call method="get" action="<%= Url.Action("CompareTotalToRMR") %>"><% fields("ProviderID") %>
+        <label>RMR excess option <input type="text" name="intRMRExcess" value="0" readonly="readonly" data-fill="<%= Url.Action("RMRExcessOption") %>" data-get data-on="ChildID" data-key="option" /></label>
+        <label>Total <input type="text" name="curTotal" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curTotalRegular" /></label>
+        <label>Monthly RMR <input type="text" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curRMRRegular" /></label>
+        <label><input type="checkbox" name="MonthlyRMR" value="true" /> Monthly RMR</label>
+        <input type="submit" value="Compare the total with the monthly RMR" /></form>
+    <form method="post" action="<%= Url.Action("AuthorizeDuplicateSubmission") %>"><% fields(filter) %>
+        <label>Control number <input type="text" name="ControlNumber" /></label><input type="submit" value="Authorize a duplicate submission" /></form>
     <% If ViewData("View") = 2 Then %>
     <h3>Several children</h3>
     <% Dim list = Sub() %>
@@ -41,7 +67,7 @@
     <form data-call method="post" action="<%= Url.Action("CalculatePayment_Multiple") %>"><% list() %>
         <label>Pay from <select name="PaymentSource"><option value="1">Schedule</option><option value="2">Attendance</option></select></label>
         <input type="submit" value="Calculate" /></form>
-    <form method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
     <% End If %>
     <p><%= Html.ActionLink("Clear", "Clear") %> | <%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
 </asp:Content>
