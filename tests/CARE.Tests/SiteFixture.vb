@@ -77,14 +77,14 @@ Public Class SiteFixture
     End Function
 
     ''' <summary>
-    ''' As Fetch, the bytes of the answer (a file the page returns). Sent once more where no answer came in five minutes:
-    ''' after a connection that it drops, fastcgi-mono-server4 can leave the next request unanswered (nginx logs a 502,
-    ''' then that request hangs), and the same request then goes through.
+    ''' As Fetch, the bytes of the answer (a file the page returns). Where nginx answers 502 or no answer came in three
+    ''' minutes, the site is started again and the request sent once more: after a connection that it drops (a thread
+    ''' abort it cannot reset), fastcgi-mono-server4 leaves every later request unanswered.
     ''' </summary>
     Public Function FetchBytes(session As CookieContainer, path As String, form As String, Optional again As Boolean = True) As Byte()
         Dim request = CType(WebRequest.Create("http://127.0.0.1:" & Port & path), HttpWebRequest)
         request.CookieContainer = session
-        request.Timeout = 300000
+        request.Timeout = 180000
         If form IsNot Nothing Then
             request.Method = "POST"
             request.ContentType = "application/x-www-form-urlencoded"
@@ -96,10 +96,13 @@ Public Class SiteFixture
         Dim response As WebResponse
         Try
             response = request.GetResponse()
+        Catch ex As WebException When again AndAlso (ex.Status = WebExceptionStatus.Timeout OrElse
+                                                    (TypeOf ex.Response Is HttpWebResponse AndAlso CType(ex.Response, HttpWebResponse).StatusCode = HttpStatusCode.BadGateway))
+            RunScript("tools/start.sh")
+            SignIn()
+            Return FetchBytes(session, path, form, False)
         Catch ex As WebException When ex.Response IsNot Nothing
             response = ex.Response
-        Catch ex As WebException When again AndAlso ex.Status = WebExceptionStatus.Timeout
-            Return FetchBytes(session, path, form, False)
         End Try
         Using response
             Dim copy As New MemoryStream
