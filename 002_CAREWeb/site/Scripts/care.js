@@ -103,8 +103,8 @@ var care = (function () {
             m = o.message || o.Message || o.msg || o.strMsg || o.parseErrorMsg || o.error || (typeof o.result === "string" ? o.result : "");
             if (o.success === false || o.result === false || o.isValid === false) return m || "Not done.";
             if (m || o.success === true || o.result === true) return m || "Done.";
-            // An answer of values only: its simple values, named.
-            return Object.keys(o).filter(function (k) { return o[k] === null || typeof o[k] !== "object"; })
+            // An answer of values only: its simple values, named (an empty one, such as no error, says nothing).
+            return Object.keys(o).filter(function (k) { return o[k] === null || (typeof o[k] !== "object" && o[k] !== ""); })
                 .map(function (k) { return k + ": " + o[k]; }).join(", ") || "Done.";
         }
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
@@ -233,6 +233,10 @@ var care = (function () {
         var form = el.form || el.closest("form");
         ask(el.getAttribute("data-fill"), el.hasAttribute("data-get"), form, null, JSON.parse(el.getAttribute("data-with") || "{}"), function (a, status) {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
+            // A map of choices (ID to name, or name to ID) gives a list its items, the numbers (the IDs) as the values.
+            if (el.tagName === "SELECT" && v && typeof v === "object" && !Array.isArray(v)) v = Object.keys(v).map(function (k) {
+                return isNumber(k) || !isNumber(String(v[k])) ? { Value: k, Text: v[k] } : { Value: v[k], Text: k };
+            });
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
             if (el.tagName === "SELECT" && v !== null && v !== undefined && typeof v !== "object" && !/^\s*</.test(String(v))) { if ([].some.call(el.options, function (o) { return o.value === String(v); })) el.value = v; }
