@@ -7,7 +7,8 @@
     <% If ViewData("RequireStrongPswd") Then %>
     <p>The new password must be a strong password.</p>
     <% End If %>
-    <form method="post" action="<%= Url.Action("ChangePassword", "Authentication", New With {.Area = ""}) %>">
+    <form method="post" action="<%= Url.Action("ChangePassword", "Authentication", New With {.Area = ""}) %>"
+          data-checks='[{"url":"<%= Url.Action("ValidateCurrentPassword", "Authentication", New With {.Area = ""}) %>","get":true,"flag":"result","ok":true,"message":"The current password is not correct."}]'>
         <input type="hidden" name="UserID" value="<%= Model.ID %>" />
         <p>User name: <%= Html.Encode(Model.Logon) %></p>
         <p><label for="CurentPassword">Current password</label> <input type="password" id="CurentPassword" name="CurentPassword" /></p>

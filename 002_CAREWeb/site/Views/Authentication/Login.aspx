@@ -23,14 +23,16 @@
         <input type="hidden" name="LicExpired" value="<%= Html.AttributeEncode(ViewData("LicExpired")) %>" />
         <input type="hidden" name="DaysFromExpiration" value="<%= Html.AttributeEncode(ViewData("DaysFromLicExpiration")) %>" />
         <p><input type="submit" id="signin" value="Sign in" />
-            <input type="submit" id="changepassword" value="Change password" formmethod="get" formaction="<%= Url.Action("ForcePasswordChange", "Authentication", New With {.Area = ""}) %>" /></p>
+            <input type="submit" id="changepassword" value="Change password" formmethod="get" formaction="<%= Url.Action("ForcePasswordChange", "Authentication", New With {.Area = ""}) %>" />
+            <input type="submit" id="forgotpassword" value="Forgot password" data-call="data-call" formmethod="get" formaction="<%= Url.Action("ResetPassword", "Authentication", New With {.Area = ""}) %>" /></p>
     </form>
     <script type="text/javascript">
         // Sign in goes through ForcePasswordChange: a user whose password must be changed (a mailed temporary one, one
         // marked so, or one expired) gets the change page it answers, wrong details its message; any other signs in.
+        // Forgot password (care.js) mails the user named a temporary password.
         document.getElementById("signin").form.addEventListener("submit", function (e) {
             var form = e.target, change = document.getElementById("changepassword"), r = new XMLHttpRequest();
-            if (e.submitter === change) return;
+            if (e.submitter !== document.getElementById("signin")) return;
             e.preventDefault();
             r.open("GET", change.getAttribute("formaction") + "?" + new URLSearchParams(new FormData(form)).toString());
             r.onload = function () {
