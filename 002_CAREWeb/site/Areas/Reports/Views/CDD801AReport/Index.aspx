@@ -4,6 +4,6 @@
     <% Dim criteria = " DivisionID ProgramGroupID Month Year DataSource=1:Current|2:Archive ExcludePrivateFamilies=false:No|true:Yes" %>
     <% Html.RenderPartial("ReportCriteria", "DisplayReport" & criteria & " isExcelExport*1:Excel_landscape|2:Excel_portrait") %>
     <h3>Export</h3>
-    <% Html.RenderPartial("ReportCriteria", "Export" & criteria & " FileName~801AExport.txt") %>
+    <% Html.RenderPartial("ReportCriteria", "Export" & criteria & " FileName~801AExport.txt^GetFileName:fileName:Year") %>
     <p>Header: /Reports/CDD801AReport/ModifyHeader/(division ID)</p>
 </asp:Content>

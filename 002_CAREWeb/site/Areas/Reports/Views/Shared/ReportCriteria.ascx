@@ -2,19 +2,33 @@
 <%-- A report's criteria form (PLAN.md "Reports"), posted to the action named first in the model "Action Field Field ...":
      each field is a form name that the action reads; "Name?" is a check box, "Name=v:Label|v:Label" a choice (_ for a
      space), "Name*v:Label|..." radio buttons with none chosen (the field is then not posted), "Name~v" a box holding v; a plain box shows ViewData(Name) when the controller sets it,
-     "Name!" one the report cannot run without (data-required: its client rules, care.js, then fail when it is empty). --%>
-<% Dim parts = CStr(Model).Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries) %>
-<form method="post" action="<%= Url.Action(parts(0)) %>" target="_blank">
-<% For Each f In parts.Skip(1)
-       Dim name = f.Split("?"c, "="c, "~"c, "*"c, "!"c)(0) %>
+     "Name!" one the report cannot run without (data-required: its client rules, care.js, then fail when it is empty).
+     A field may end "@Action:key:Field[:Parameter]": a list (several choices where the name ends IDs) that care.js fills
+     from Action's answer (its key) when Field (or Field_Field) changes (sent as Parameter), or "^Action:..." a box so filled.
+     ">Action:Label" is a further button that posts the form to Action; "&Action:Words" a check that care.js calls
+     before the form posts, whose answer True lets it post (else Words show). --%>
+<% Dim parts = CStr(Model).Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)
+   Dim checks = parts.Where(Function(p) p.StartsWith("&")).Select(Function(p) New With {.url = Url.Action(p.Substring(1).Split(":"c)(0)), .ok = True, .message = p.Split(":"c)(1).Replace("_", " ")}) %>
+<form method="post" action="<%= Url.Action(parts(0)) %>" target="_blank"<% If checks.Any() Then %> data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>"<% End If %>>
+<% For Each t In parts.Skip(1).Where(Function(p) Not p.StartsWith(">") AndAlso Not p.StartsWith("&"))
+       Dim at = t.IndexOfAny({"@"c, "^"c}), f = If(at < 0, t, t.Substring(0, at)), fill = ""
+       Dim name = f.Split("?"c, "="c, "~"c, "*"c, "!"c)(0)
+       If at >= 0 Then
+           Dim p = t.Substring(at + 1).Split(":"c)
+           fill = String.Format(" data-fill=""{0}"" data-get=""data-get"" data-key=""{1}"" data-on=""{2}""", Url.Action(p(0)), p(1), p(2).Replace("_"c, " "c)) &
+               If(p.Length > 3, " data-with='{""" & p(3) & """:""" & p(2) & """}'", "")
+       End If %>
     <p><label for="<%= name %>"><%= name %></label>
-    <% If f.EndsWith("?") Then %><input type="checkbox" id="<%= name %>" name="<%= name %>" value="true" />
+    <% If at >= 0 AndAlso t(at) = "@"c Then %><select id="<%= name %>" name="<%= name %>"<%= fill %><%= If(name.EndsWith("IDs"), " multiple=""multiple""", "") %>><option value="<%= If(f.Contains("~"), f.Substring(f.IndexOf("~") + 1), "") %>"></option></select>
+    <% ElseIf f.EndsWith("?") Then %><input type="checkbox" id="<%= name %>" name="<%= name %>" value="true" />
     <% ElseIf f.Contains("*") Then
            For Each o In f.Substring(f.IndexOf("*") + 1).Split("|"c) %><input type="radio" name="<%= name %>" value="<%= o.Split(":"c)(0) %>" /><%= o.Split(":"c)(1).Replace("_", " ") %> <% Next %>
     <% ElseIf f.Contains("=") Then %><select id="<%= name %>" name="<%= name %>">
         <% For Each o In f.Substring(f.IndexOf("=") + 1).Split("|"c) %><option value="<%= o.Split(":"c)(0) %>"><%= o.Split(":"c)(1).Replace("_", " ") %></option><% Next %>
     </select>
-    <% Else %><input type="text" id="<%= name %>" name="<%= name %>"<%= If(f.EndsWith("!"), " data-required=""data-required""", "") %> value="<%= Html.AttributeEncode(If(f.Contains("~"), f.Substring(f.IndexOf("~") + 1), ViewData(name))) %>" /><% End If %></p>
+    <% Else %><input type="text" id="<%= name %>" name="<%= name %>"<%= If(f.EndsWith("!"), " data-required=""data-required""", "") %><%= fill %> value="<%= Html.AttributeEncode(If(f.Contains("~"), f.Substring(f.IndexOf("~") + 1), ViewData(name))) %>" /><% End If %></p>
 <% Next %>
     <input type="submit" value="View report" />
+<% For Each b In parts.Where(Function(p) p.StartsWith(">")) %>
+    <input type="submit" formaction="<%= Url.Action(b.Substring(1).Split(":"c)(0)) %>" value="<%= b.Split(":"c)(1).Replace("_", " ") %>" /><% Next %>
 </form>
