@@ -12,5 +12,6 @@
     <p><a href="<%= Url.Action("Add", "FamilyIncome", New With {.parentId = Model.ID}) %>">Add income</a></p>
     <% Html.RenderAction("ListContent", "FamilyIncome", New With {.parentId = Model.ID}) %>
     <% End If %>
+    <% If Model.ID > 0 Then %><p><a href="<%= Url.Action("DisplayReport2", "IncomeCalculationSheetReport", New With {.Area = "Reports", .incomeFeeID = Model.ID}) %>" target="_blank">Income calculation sheet</a></p><% End If %>
     <p><a href="<%= Url.Action("IncomeFee", "Family", New With {.id = Model.FamilyID}) %>">Back to income and fees</a></p>
 </asp:Content>

@@ -76,6 +76,10 @@
     <% i += 1 %>
     <% Next %>
     <% End If %>
+    <% For Each r In {New With {.Action = "DisplayReport_Dashboard", .Field = "ReminderType", .Label = "Print family reminders"}, New With {.Action = "DisplayReport_Dashboard_Provider", .Field = "ProvReminderType", .Label = "Print provider reminders"}} %>
+    <form method="post" action="<%= Url.Action(r.Action, "ReminderReport", New With {.Area = "Reports"}) %>" target="_blank">
+        <select name="<%= r.Field %>"><option value="0">All</option><option value="1">Reminders</option><option value="2">Compliance</option></select> <input type="submit" value="<%= r.Label %>" /></form>
+    <% Next %>
 
     <h3>Favorite reports</h3>
     <ul>

@@ -19,4 +19,10 @@
         <input type="hidden" name="PaymentSource" value="2" />
         <input type="submit" value="Calculate from this attendance" />
     </form>
+    <form method="post" action="<%= Url.Action("DisplayReport_ProviderPayment", "AttendanceHistoryReport", New With {.Area = "Reports"}) %>" target="_blank">
+        <input type="hidden" name="ChildID" value="<%= ViewData("ChildID") %>" /><input type="hidden" name="ProviderID" value="<%= ViewData("ProviderID") %>" />
+        <input type="hidden" name="StartDate" value="<%= ViewData("StartDate") %>" /><input type="hidden" name="StopDate" value="<%= ViewData("StopDate") %>" />
+        <label>Notes <input type="text" name="PPNotes" /></label> <label>Family specialist note <input type="text" name="FamilySpecialistNote" /></label>
+        <input type="submit" value="Print attendance history" />
+    </form>
 </asp:Content>

@@ -41,7 +41,7 @@
     <h3>Export</h3>
     <% ' Exporting, transferring and posting garnishments are for the divisions the user may edit. 
        Dim division = "{""url"":""" & Url.Action("ValidateDivision") & """}" %>
-    <form method="get" action="<%= Url.Action("ShowExportForm") %>" data-checks="<%= Html.AttributeEncode("[" & division & "]") %>"><% criteria() %><input type="submit" value="Export" /></form>
+    <form method="get" action="<%= Url.Action("ShowExportForm") %>" data-checks="<%= Html.AttributeEncode("[" & division & ",{""url"":""" & Url.Action("CheckVoucherErrorReport", "VoucherReport", New With {.Area = "Reports"}) & """,""flag"":""error"",""message"":""There are pre-export errors: print the voucher error report.""}]") %>"><% criteria() %><input type="submit" value="Export" /></form>
     <h3>Garnishments</h3>
     <form data-call method="post" action="<%= Url.Action("PostGarnishment") %>" data-checks="<%= Html.AttributeEncode("[" & division & ",{""url"":""" & Url.Action("CheckDuplicateGarnishment") & """,""flag"":""duplicate"",""message"":""Garnishments were already posted for these payments.""}]") %>"><% criteria() %><input type="submit" value="Post garnishments" /></form>
     <% If ViewData("VoucherFundingSourceTransferOption") Then %>

@@ -51,7 +51,8 @@
         <% criteria(True) %>
         <input type="submit" value="Check duplicates" />
     </form>
-    <form data-call method="post" action="<%= Url.Action("Post") %>">
+    <form data-call method="post" action="<%= Url.Action("Post") %>"
+          data-checks='[{"url":"<%= Url.Action("CheckPreVoucherErrorReport", "PreVoucherReport", New With {.Area = "Reports"}) %>","get":true,"flag":"error","message":"There are pre-voucher errors: print the pre-voucher error report."}]'>
         <% criteria(True) %>
         <input type="submit" value="Post" />
     </form>

@@ -12,5 +12,7 @@
         <input type="hidden" name="fixedPayments" value="2" /><input type="hidden" name="OnHold" value="2" /><input type="hidden" name="SortBy" value="0" />
         <label>Page break by provider <select name="ProviderPageBreak"><option value="false">No</option><option value="true">Yes</option></select></label>
         <input type="submit" value="Print" />
+        <input type="submit" value="Print pre-voucher errors" formaction="<%= Url.Action("PrintPreVoucherErrorReport", "PreVoucherReport", New With {.Area = "Reports"}) %>" />
+        <input type="submit" value="Print duplicate payments" formaction="<%= Url.Action("DisplayPreVoucherDuplicateReport", "PreVoucherReport", New With {.Area = "Reports"}) %>" />
     </form>
 </asp:Content>
