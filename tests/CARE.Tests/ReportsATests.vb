@@ -193,6 +193,15 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub J100_TheAgingsExportButtonExportsTheFamily()
+        Dim export = Regex.Match(Page("/Reports/ARAgingReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        Dim file = Site.FetchBytes(Site.Cookies, export, SiteFixture.Form("DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026"))
+        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(file))
+            Assert.Contains("Fam" & T & ", Pat", book.Workbook.Worksheets(1).Cells.Select(Function(c) c.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J103_J104_AttendanceEnrollmentAndExceptions()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString()}
         AssertPdf(Report("/Reports/AttendanceEnrollmentReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Ill", "-3.0000")
@@ -218,6 +227,14 @@ Public Class ReportsATests
         Assert.Contains("168.0000 Calculation Grand Total 168.0000", april)
         criteria(7) = "04/10/2026"
         Assert.Contains("56.0000 Calculation Grand Total 56.0000", Texts(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria)))
+    End Sub
+
+    <Fact>
+    Public Sub J105_ThePaymentEntrysAttendancePagePrintsItsHistory()
+        Dim form = Regex.Match(Page($"/ProviderPayment/ProviderPaymentEntry/Attendance?childID={Kid}&providerID={Prov}&startDate=02/01/2026&stopDate=02/28/2026&setDefault=true"),
+                               "<form method=""post"" action=""([^""]+DisplayReport_ProviderPayment)""[\s\S]*?</form>")
+        Dim fields = Regex.Matches(form.Value, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Match)().SelectMany(Function(m) {m.Groups(1).Value, Net.WebUtility.HtmlDecode(m.Groups(2).Value)})
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, form.Groups(1).Value, SiteFixture.Form(fields.ToArray()))), "08:00 AM-04:00 PM", "Ill", "13.0000")
     End Sub
 
     <Fact>
@@ -266,11 +283,26 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub J108_TheCriteriaFillTheDueDateAndTheProgramGroupsFormat()
+        Dim screen = Page("/Reports/AttendanceSheetReport")
+        Dim fill = Function(field As String) Regex.Match(screen, "data-fill=""([^""]+)""[^>]*data-on=""" & field & """").Groups(1).Value
+        Assert.Contains("""dueDate"":""5/5/2026""", Page(fill("StopDate") & "?StopDate=04/30/2026"))
+        Assert.Contains("""format"":", Page(fill("ProgramGroupID") & "?ProgramGroupID=0"))
+    End Sub
+
+    <Fact>
     Public Sub J111_AuditLog()
         Dim file = Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026")
         AssertPdf(file, "Changed " & T)
         ' The provider's one entry (of no item) is counted.
         Assert.Matches("\(1\) Tj ET\s+BT [^(]*\(Total Items:\) Tj", file)
+    End Sub
+
+    <Fact>
+    Public Sub J111_TheItemsListIsTheCategorys()
+        Dim fill = Regex.Match(Page("/Reports/AuditLogReport"), "data-fill=""([^""]+)""[^>]*data-on=""AuditLogCategoryID""").Groups(1).Value
+        Dim category = Sql("SELECT ""AuditLogCategoryID"" FROM ""tlkpAuditLogCategory"" WHERE ""AuditLogCategory"" = 'Category " & T & "'")
+        Assert.Contains("""name"":""Item " & T & """", Page(fill & "?CategoryID=" & category))
     End Sub
 
     <Fact>
@@ -304,6 +336,18 @@ Public Class ReportsATests
         ' The receipt's amount box: the 40 it applied, beside its date.
         Assert.Matches("\(40\.0000\) Tj ET\s+BT [^(]*\(\$\) Tj", file)
         Assert.Equal("True", Report("/Reports/CashReceiptRegisterReport/HasData", "DivisionID", "0"))
+    End Sub
+
+    <Fact>
+    Public Sub J118_TheReceiptsPagePrintsTheRegisterWhenItHasDataAndItsExceptions()
+        Dim screen = Page("/FamilyFee/CashReceiptEntry/Print?UserID=0")
+        Dim register = Regex.Match(screen, "action=""([^""]+CashReceiptRegisterReport/DisplayReport)""").Groups(1).Value
+        Dim hasData = Regex.Match(screen, """url"":""([^""]+)""[^>]*There are no cash receipts").Groups(1).Value
+        Dim form = SiteFixture.Form("UserID", "0", "DivisionID", "0", "Format", "1", "SortBy", "1")
+        Assert.Equal("True", Site.Fetch(Site.Cookies, hasData, form))
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, register, form)), "Pat Fam" & T)
+        Dim exceptions = Regex.Match(screen, "value=""Print exceptions"" formaction=""([^""]+)""").Groups(1).Value
+        Assert.Contains("%PDF", Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, exceptions, form)))
     End Sub
 
     <Fact>

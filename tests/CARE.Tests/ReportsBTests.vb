@@ -139,6 +139,13 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J133_TheTasksListIsTheComplianceTypes()
+        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ComplianceReport"), "data-fill=""([^""]+)""[^>]*data-on=""ComplianceType""").Groups(1).Value
+        Assert.Contains("""name"":""Recertify " & T & """", Site.GetPage(fill & "?ComplianceTypeID=1"))
+        Assert.DoesNotContain("Recertify " & T, Site.GetPage(fill & "?ComplianceTypeID=3"))
+    End Sub
+
+    <Fact>
     Public Sub J121_CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
         Dim header = Report("/Reports/CD9608BReport/SaveHeader/1", "VendorNumber=V{T}&AgencyContact=Ann&TelephoneNumber=555-0199")
         Assert.Contains("value=""V" & T & """", header)
@@ -269,6 +276,12 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J123_TheExportsFileNameIsTheDivisionsVendorNumberAndTheMonth()
+        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/CDD801AReport"), "data-fill=""([^""]+)""[^>]*data-key=""fileName""").Groups(1).Value
+        Assert.Contains("_022026.txt""", Site.GetPage(fill & "?DivisionID=1&Month=2&Year=2026"))
+    End Sub
+
+    <Fact>
     Public Sub J128_J134_AbsencesAndTheirDateChecks()
         ' The child attends 2 and 3 February and nothing after, so 4–13 February are eight scheduled days absent in a row.
         Dim criteria = "DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount="
@@ -276,6 +289,17 @@ Public Class ReportsBTests
         Assert.DoesNotContain("Kid" & T, Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "9"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ChildAbsenceReport/DisplayReport", "DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=1/1/2026"))
         Assert.Contains("You must enter a start date.", Report("/Reports/DailyMealCountReport/DisplayReport", "DivisionID=1&StopDate=2/6/2026"))
+    End Sub
+
+    <Fact>
+    Public Sub J128_J134_TheExportButtonsExportTheAbsences()
+        For Each r In {"ChildAbsenceReport|DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&TerminationStatus=2",
+                       "ConsecutiveAbsenceReport|DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount=8"}
+            Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/" & r.Split("|"c)(0)), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+            Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, Fill(r.Split("|"c)(1)))))
+                Assert.Contains(book.Workbook.Worksheets(1).Cells, Function(c) c.Text.Contains("Kid" & T))
+            End Using
+        Next
     End Sub
 
     <Fact>

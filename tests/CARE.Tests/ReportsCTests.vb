@@ -299,6 +299,16 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
+    Public Sub J164_TheSchoolsTracksFillTheTrackList()
+        Sql("INSERT INTO ""tlkpSchoolDistrict"" (""SchoolDistrictID"", ""SchoolDistrict"") SELECT coalesce(max(""SchoolDistrictID""), 0) + 1, 'D" & T & "' FROM ""tlkpSchoolDistrict""")
+        Dim school = Sql("INSERT INTO ""tblSchool"" (""SchoolID"", ""SchoolName"", ""SchoolDistrictID"", ""Inactive"") SELECT coalesce(max(""SchoolID""), 0) + 1, 'S" & T & "', " &
+                         "(SELECT ""SchoolDistrictID"" FROM ""tlkpSchoolDistrict"" WHERE ""SchoolDistrict"" = 'D" & T & "'), false FROM ""tblSchool"" RETURNING ""SchoolID""")
+        Sql("INSERT INTO ""tlkpSchoolTrack"" (""SchoolTrackID"", ""SchoolTrack"", ""SchoolID"", ""Inactive"") SELECT coalesce(max(""SchoolTrackID""), 0) + 1, 'Track " & T & "', " & school & ", false FROM ""tlkpSchoolTrack""")
+        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/FamilyReport"), "data-fill=""([^""]+)""[^>]*data-on=""SchoolID""").Groups(1).Value
+        Assert.Contains(""":""Track " & T & """", Site.GetPage(fill & "?SchoolId=" & school))
+    End Sub
+
+    <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
         Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",

@@ -170,6 +170,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J182_TheIncomeRecordsPageLinksItsCalculationSheet()
+        Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
+        Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/CaseManagement/FamilyIncomeFeeHistory/Show/" & income), "href=""([^""]+DisplayReport2[^""]+)""").Groups(1).Value
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, Net.WebUtility.HtmlDecode(link), Nothing)), "Pat Fam{T}|Wages {T}")
+    End Sub
+
+    <Fact>
     Public Sub J188_SavedApplicationSignedAndFiledInTheFamilyDocuments()
         Dim criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
         Dim id = Report("/Reports/MELRATIA9600Report/Save9600Report", criteria)
@@ -207,6 +214,23 @@ Public Class ReportsDTests
     Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
         AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
         Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
+    End Sub
+
+    <Fact>
+    Public Sub J201_TheQueuesPagesPrintTheErrorsAndDuplicatesAndCheckBeforePosting()
+        Dim print = Site.GetPage("/ProviderPayment/ProviderPaymentQueue/ShowCriteriaForm")
+        Dim criteria = "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2&OnHold=2&SortBy=0&ProviderPageBreak=false"
+        For Each b In {"Print pre-voucher errors|Provider {T}|AP{T}|MISSING", "Print duplicate payments|Provider {T}|Kid{T}, Kim|7002"}
+            Dim action = System.Text.RegularExpressions.Regex.Match(print, "value=""" & b.Split("|"c)(0) & """ formaction=""([^""]+)""").Groups(1).Value
+            AssertPdf(Report(action, criteria), b.Substring(b.IndexOf("|"c) + 1))
+        Next
+        Dim check = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/ProviderPayment/ProviderPaymentQueue"), """url"":""([^""]+CheckPreVoucherErrorReport)""").Groups(1).Value
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreVoucherErrorReport'")
+        Try
+            Assert.Contains("""error"":true", Site.GetPage(check & "?" & criteria.Replace("{P}", Prov.ToString())))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = 'False' WHERE ""OptionName"" = 'PreVoucherErrorReport'")
+        End Try
     End Sub
 
     ''' <summary>The pre-voucher layouts that an option picks: NorreZa (PreVoucherReportFormat 2), the DradeRen detail summary

@@ -164,6 +164,14 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub J213_TheExportIsCheckedForDataBeforeItPosts()
+        Dim check = System.Text.RegularExpressions.Regex.Match(Net.WebUtility.HtmlDecode(Site.GetPage("/Reports/ProviderPaymentStatisticalExportReport")), """url"":""([^""]+)"",""ok"":true").Groups(1).Value
+        Dim criteria = "DivisionID=1&DataSource=0&ServiceDateFrom=2/1/2026&ServiceDateTo=2/28/2026&isExcelExport=1"
+        Assert.Equal("True", Site.Fetch(Site.Cookies, check, criteria))
+        Assert.Equal("False", Site.Fetch(Site.Cookies, check, criteria.Replace("2026", "1990")))
+    End Sub
+
+    <Fact>
     Public Sub J217_RankExportHoldsTheRankedFamiliesInTheRankRange()
         Dim criteria = "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&isExcelExport=1&RankStart="
         Assert.Contains(Fill("2,{Fam},Fam{T},Pat,2345.6700,3,1/1/2026,{Kid},Kid{T},Kim,3/1/2022,"), Report("/Reports/RankReport/DisplayReport", criteria & "2"))
@@ -180,6 +188,21 @@ Public Class ReportsETests
             AssertPdf(Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"), "Provider {T}|Visit {T}")
             Sql("UPDATE ""tlnkSpecialistUser"" SET ""ExpirationNotice"" = 2 WHERE ""SpecialistID"" = " & specialist)
             Assert.DoesNotContain("Visit " & T, Report("/Reports/ReminderReport/DisplayReport_Dashboard_Provider", "ProvReminderType=0"))
+        Finally
+            Sql("DELETE FROM ""tlnkSpecialistUser"" WHERE ""SpecialistID"" = " & specialist)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J222_TheDashboardPrintsItsReminders()
+        Dim specialist = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")
+        Sql("INSERT INTO ""tlnkSpecialistUser"" (""SpecialistID"", ""UserID"", ""ExpirationNotice"") VALUES (" & specialist & ", 1, 30)")
+        Try
+            Dim forms = System.Text.RegularExpressions.Regex.Matches(Site.GetPage("/CaseManagement/Home/Dashboard"), "action=""([^""]+ReminderReport[^""]+)""[^<]*<select name=""(\w+)""")
+            Assert.Equal(2, forms.Count)
+            For Each f In {New With {.Form = forms(0), .Texts = "Fam{T}, Pat|Recertify {T}"}, New With {.Form = forms(1), .Texts = "Provider {T}|Visit {T}"}}
+                AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, f.Form.Groups(1).Value, f.Form.Groups(2).Value & "=0")), f.Texts)
+            Next
         Finally
             Sql("DELETE FROM ""tlnkSpecialistUser"" WHERE ""SpecialistID"" = " & specialist)
         End Try
@@ -211,6 +234,22 @@ Public Class ReportsETests
         End Try
         AssertPdf(Report("/Reports/VoucherReport/PrintCheckReport", "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&" &
                          "CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"), "Kim Kid{T}|1234.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J241_TheHistoryPagesPrintErrorsAndGarnishmentsAndCheckBeforeTheExport()
+        Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
+        Dim print = Site.GetPage("/ProviderPayment/ProviderPaymentHistory/ShowCriteriaForm")
+        Dim action = Function(label As String) System.Text.RegularExpressions.Regex.Match(print, "value=""" & label & """ formaction=""([^""]+)""").Groups(1).Value
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, action("Print pre-export errors"), Fill("DivisionID=1&ProviderID={Prov}"))), "Provider {T}|No AP ID")
+        Assert.Contains("%PDF", Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, action("Print garnishments"), Fill("DivisionID=1&ProviderID={Prov}"))))
+        Dim check = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/ProviderPayment/ProviderPaymentHistory"), """url"":""([^""]+CheckVoucherErrorReport)""").Groups(1).Value
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreExportErrorReport'")
+        Try
+            Assert.Contains("""error"":true", Site.Fetch(Site.Cookies, check, Fill("DivisionID=1&ProviderID={Prov}")))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = 'False' WHERE ""OptionName"" = 'PreExportErrorReport'")
+        End Try
     End Sub
 
     <Fact>
@@ -257,6 +296,23 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub J230_TheSchoolsTracksFillTheTrackList()
+        Dim school = Sql("SELECT ""SchoolID"" FROM ""tblSchool"" WHERE ""SchoolName"" = 'School " & T & "'")
+        Sql("INSERT INTO ""tlkpSchoolTrack"" (""SchoolTrackID"", ""SchoolTrack"", ""SchoolID"", ""Inactive"") SELECT coalesce(max(""SchoolTrackID""), 0) + 1, 'Track " & T & "', " & school & ", false FROM ""tlkpSchoolTrack""")
+        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SSAMonthlyChildCareReport"), "data-fill=""([^""]+)""[^>]*data-on=""SchoolID""").Groups(1).Value
+        Assert.Contains(""":""Track " & T & """", Site.GetPage(fill & "?SchoolId=" & school))
+    End Sub
+
+    <Fact>
+    Public Sub J233_TheStatusListFollowsTheFormatAndTheExportButtonExports()
+        Dim page = Site.GetPage("/Reports/StatusNoteReport")
+        Dim statuses = System.Text.RegularExpressions.Regex.Match(page, "data-fill=""([^""]+)""[^>]*data-on=""ReportFormat""").Groups(1).Value
+        Assert.Contains("""Waiting " & T & """:""", Site.GetPage(statuses & "?statusCategory=2"))
+        Dim export = System.Text.RegularExpressions.Regex.Match(page, "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, export, Fill("ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026"))), "Pat Fam{T}|Moving E")
+    End Sub
+
+    <Fact>
     Public Sub J242_WaivedFeeExportHoldsTheRows()
         Site.GetPage("/Reports/WaivedFeeReport")
         Dim form = "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026"
@@ -281,6 +337,12 @@ Public Class ReportsETests
         Dim text = Report("/Reports/SubsidizedProviderReport/Export", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1&Export=1")
         Assert.Contains(Fill("{Prov}" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "PROVIDER {T}").ToUpper(), text)
         Assert.Contains(Fill(vbTab & "032026" & vbTab & "P{T}" & vbTab).ToUpper(), text)
+    End Sub
+
+    <Fact>
+    Public Sub J234_TheProviderTypesListFollowsTheLicensedChoice()
+        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SubsidizedProviderReport"), "data-fill=""([^""]+)""[^>]*data-on=""ExcludeLicensedProvider""").Groups(1).Value
+        Assert.Contains(""":""Center " & T & """", Site.GetPage(fill & "?ExcludeLicensed=false"))
     End Sub
 
     <Fact>

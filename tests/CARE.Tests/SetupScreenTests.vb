@@ -190,6 +190,48 @@ Public Class SetupScreenTests
         Next
     End Sub
 
+    ''' <summary>J270, J271: a description's fee schedule of a date, chosen on its page (the descriptions listed, their dates
+    ''' filled), a fee added through its Add link, listed in place, and the schedule deleted.</summary>
+    <Fact>
+    Public Sub FeeScheduleOfADateIsChosenAddedToListedAndDeleted()
+        Dim tag = TestData.UniqueText()
+        Dim description = Regex.Match(Site.Post("/Setup/FamilyFeeDescription/Create?parentId=0", "Name", "Scale " & tag), "/Setup/FamilyFeeDescription/Edit/(\d+)\?").Groups(1).Value
+        Dim page = Function() Site.GetPage("/Setup/FamilyFeeSchedule/ListByEffectiveDate?DescriptionID=" & description & "&EffectiveDate=01/01/2031&IsNew=false")
+        Dim list = page()
+        Assert.Contains("<option value=""" & description & """>Scale " & tag & "</option>", list)
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(list, "href=""([^""]*/AddFee\?[^""]*)""").Groups(1).Value))
+        Site.Post(FormAction(add), "EffectiveDate", "01/01/2031", "FamilyFeeDescriptionID", description, "FamilySize", "3", "FamilyIncome", "2500", "HourlyFee", "1", "RateTypeID", "1", "Percentile", "0")
+        list = page()
+        Assert.Contains("<td>2500.0000</td>", list)
+        Dim dates = Regex.Match(list, "data-fill=""([^""]+)""[^>]*data-on=""DescriptionID""").Groups(1).Value
+        Assert.Contains("1/1/2031", Site.GetPage(dates & "?DescriptionID=" & description))
+        Dim delete = Regex.Match(list, "<form data-call method=""post"" action=""([^""]+)"">\s*<input type=""hidden"" name=""DescriptionID"" value=""(\d+)"" /><input type=""hidden"" name=""EffectiveDate"" value=""([^""]+)""")
+        Assert.Contains("successfully deleted", Site.Post(delete.Groups(1).Value, "DescriptionID", delete.Groups(2).Value, "EffectiveDate", delete.Groups(3).Value))
+        Assert.DoesNotContain("<td>2500.0000</td>", page())
+    End Sub
+
+    ''' <summary>J280: a row added to an income scale of a date through its page's Add link, listed there in place.</summary>
+    <Fact>
+    Public Sub EligibilityScaleOfADateIsAddedToAndListed()
+        Dim list = Function() Site.GetPage("/Setup/FoodProgramEligibility/ListByEffectiveDate?EffectiveDate=07/01/2032&IsNew=false")
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(list(), "href=""([^""]*/AddEligibility\?[^""]*)""").Groups(1).Value))
+        Assert.Contains("value=""07/01/2032", add)
+        Dim status = AttendanceFeeData.Scalar("INSERT INTO ""tlkpFoodProgramEligibilityStatus"" (""FoodProgramEligibilityStatus"", ""FoodProgramEligibilityStatusCode"") VALUES ('Free', 'F') RETURNING ""FoodProgramEligibilityStatusID""")
+        Site.Post(FormAction(add), "EffectiveDate", "07/01/2032", "FamilySize", "4", "IncomeStart", "1", "IncomeStop", "98765", "FoodProgramEligibilityStatusID", status.ToString())
+        Assert.Contains("<td>98765.0000</td>", list())
+    End Sub
+
+    ''' <summary>J300: the program search shows a typed ID's name (LookupName), and lists the programs of a display choice in place.</summary>
+    <Fact>
+    Public Sub ProgramSearchNamesTheIDAndListsByDisplay()
+        Dim index = Site.GetPage("/Setup/Program")
+        Dim program = AttendanceFeeData.Scalar("SELECT min(""ProgramID"") FROM ""tblProgram""")
+        Dim lookup = Regex.Match(index, "data-fill=""([^""]+)""[^>]*data-on=""ProgramID""").Groups(1).Value
+        Assert.Contains("""name"":""" & AttendanceFeeData.Scalar("SELECT ""ProgramName"" FROM ""tblProgram"" WHERE ""ProgramID"" = @p0", program).ToString() & """", Site.GetPage(lookup & "?id=" & program.ToString()))
+        Dim listing = Regex.Match(index, "<form data-call=""data-call"" method=""get"" action=""([^""]+)""").Groups(1).Value
+        Assert.Contains("/Setup/Program/Edit/" & program.ToString() & "?", Site.GetPage(listing & "?Display=2"))
+    End Sub
+
     <Fact>
     Public Sub RateBookRatesOfAnEffectiveDateAreListedAndOpenedByTheirToken()
         Dim tag = TestData.UniqueText()

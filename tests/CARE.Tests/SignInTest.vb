@@ -29,4 +29,23 @@ Public Class SignInTest
         Assert.Contains(">Security</a>", dashboard)
         Assert.DoesNotContain("Provider Payment", dashboard)
     End Sub
+
+    ''' <summary>J001: the login page's Forgot password mails the user named a temporary password (the SendGrid stand-in's
+    ''' file), which signs in to the change page; that page checks the current password (ValidateCurrentPassword) before it posts.</summary>
+    <Fact>
+    Public Sub ForgotPasswordMailsATemporaryPasswordWhoseChangePageChecksIt()
+        Dim logon = "user" & TestData.UniqueText(), email = logon & "@example.org"
+        Site.Post("/Utilities/User/Create", "Logon", logon, "Email", email, "FirstName", "Test", "LastName", logon, "GroupID", "1", "DivisionID", "1", "DivisionAdmin", "false",
+                  "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false", "SMSCaseloadOnly", "false", "Password", "Passw0rd1")
+        Dim session As New CookieContainer
+        Dim reset = Text.RegularExpressions.Regex.Match(Site.Fetch(session, "/Authentication/Login", Nothing), "id=""forgotpassword""[^>]*formaction=""([^""]+)""").Groups(1).Value
+        Assert.Contains("""error"":""""", Site.Fetch(session, reset & "?username=" & logon & "&password=", Nothing))
+        Dim mail = IO.Directory.GetFiles(IO.Path.Combine(Site.Root, ".run", "mail")).Select(Function(f) IO.File.ReadAllText(f)).Single(Function(t) t.Contains("To: " & email))
+        Dim temporary = Text.RegularExpressions.Regex.Match(mail, "Your temporary password is: (.+)").Groups(1).Value.Trim()
+
+        Dim change = Site.Fetch(session, "/Authentication/ForcePasswordChange?username=" & logon & "&password=" & Uri.EscapeDataString(temporary), Nothing)
+        Dim check = Text.RegularExpressions.Regex.Match(change, """url"":""([^""]+)""").Groups(1).Value & "?UserID=" & Text.RegularExpressions.Regex.Match(change, "name=""UserID"" value=""(\d+)""").Groups(1).Value
+        Assert.Contains("""result"":false", Site.Fetch(session, check & "&CurentPassword=wrong", Nothing))
+        Assert.Contains("""result"":true", Site.Fetch(session, check & "&CurentPassword=" & Uri.EscapeDataString(temporary), Nothing))
+    End Sub
 End Class
