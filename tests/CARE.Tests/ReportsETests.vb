@@ -243,7 +243,7 @@ Public Class ReportsETests
         Dim action = Function(label As String) System.Text.RegularExpressions.Regex.Match(print, "value=""" & label & """ formaction=""([^""]+)""").Groups(1).Value
         AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, action("Print pre-export errors"), Fill("DivisionID=1&ProviderID={Prov}"))), "Provider {T}|No AP ID")
         Assert.Contains("%PDF", Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, action("Print garnishments"), Fill("DivisionID=1&ProviderID={Prov}"))))
-        Dim check = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/ProviderPayment/ProviderPaymentHistory"), """url"":""([^""]+CheckVoucherErrorReport)""").Groups(1).Value
+        Dim check = System.Text.RegularExpressions.Regex.Match(Net.WebUtility.HtmlDecode(Site.GetPage("/ProviderPayment/ProviderPaymentHistory")), """url"":""([^""]+CheckVoucherErrorReport)""").Groups(1).Value
         Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreExportErrorReport'")
         Try
             Assert.Contains("""error"":true", Site.Fetch(Site.Cookies, check, Fill("DivisionID=1&ProviderID={Prov}")))
