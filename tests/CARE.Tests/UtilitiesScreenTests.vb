@@ -56,7 +56,7 @@ Public Class UtilitiesScreenTests
     End Sub
 
     ''' <summary>J345, J347: any group's rights show on the Security page (its script running), whose group and user forms
-    ''' open in place and call their actions from it.</summary>
+    ''' open in place and call their actions from it; their checks refuse another group's name.</summary>
     <Fact>
     Public Sub TheSecurityPageShowsAnyGroupAndOpensItsFormsInPlace()
         Dim groupName = "group" & TestData.UniqueText()
@@ -70,7 +70,13 @@ Public Class UtilitiesScreenTests
         Assert.Contains("<form data-call method=""get"" action=""/Utilities/Group/CopyGroupRights"">", page)
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Security/UserSettings""><input type=""hidden"" name=""id"" value=""{userID}"" />", page)
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Group/Edit""><input type=""hidden"" name=""Id"" value=""{groupID}"" />", page)
-        Assert.Contains("<form data-call method=""post"" action=""/Utilities/Group/Edit"">", Site.GetPage("/Utilities/Group/Edit?Id=" & groupID))
+        ' A name another group has is refused on New and Edit: each form names GroupExists, which care.js calls before it posts.
+        Dim Check = Function(fragment As String, query As String) Site.GetPage(Regex.Match(fragment, "data-checks='\[\{""url"":""([^""]+GroupExists)""").Groups(1).Value & query).ToLower()
+        Dim edit = Site.GetPage("/Utilities/Group/Edit?Id=" & groupID)
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/Group/Edit""", edit)
+        Assert.Equal("true", Check(edit, "?groupName=Administrator&Id=" & groupID))
+        Assert.Equal("false", Check(edit, "?groupName=" & groupName & "&Id=" & groupID))
+        Assert.Equal("true", Check(Site.GetPage("/Utilities/Group/NewGroup"), "?groupName=" & groupName & "&Id=0"))
         Assert.Equal("True", Site.Post("/Utilities/Group/Edit", "Id", groupID.ToString(), "Name", groupName & "e", "DisplayLicenseExpirationNotice", "false"))
         Assert.Equal(groupName & "e", Sql("SELECT ""GroupName"" FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
     End Sub
