@@ -1,8 +1,8 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- A rate book's details (RateBook_subRateBookDetailItem rows), each opened for editing through EditDetail. --%>
+<%-- A rate book's details (RateBook_subRateBookDetailItem rows), each opened for editing in place through EditDetail. --%>
 <% Html.RenderPartial("ListContent", Model, New ViewDataDictionary()) %>
 <ul>
 <% For Each d In Model %>
-    <li><a href="<%= Url.Action("EditDetail", New With {.RateBookID = ViewData("RateBookID"), .RateBookDetailID = d.RateBookDetailID, .RateBookDetailDisplay = ViewData("RateDisplay")}) %>">Edit detail <%= d.RateBookDetailID %></a></li>
+    <li><form data-call method="get" action="<%= Url.Action("EditDetail") %>"><input type="hidden" name="RateBookID" value="<%= ViewData("RateBookID") %>" /><input type="hidden" name="RateBookDetailID" value="<%= d.RateBookDetailID %>" /><input type="hidden" name="RateBookDetailDisplay" value="<%= ViewData("RateDisplay") %>" /><input type="submit" value="Edit detail <%= d.RateBookDetailID %>" /></form></li>
 <% Next %>
 </ul>
