@@ -218,6 +218,7 @@ Public MustInherit Class EntityRepository(Of T)
                     ' to the caller.
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidationException("You do not have permission to delete data for this " & levelName & ".")
                 End If
@@ -254,6 +255,7 @@ Public MustInherit Class EntityRepository(Of T)
                 If dataRestrictionsOk = True Then
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidationException("You do not have permission to delete data for this " & levelName & ".")
                 End If
