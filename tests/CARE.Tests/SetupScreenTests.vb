@@ -210,6 +210,24 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("/Setup/RateBook/Delete/0.0000_24.0000", rates & shown)
     End Sub
 
+    ''' <summary>J312: the rate book page opens a new detail, its new rate sheet and the detail saved from it in place
+    ''' (data-call), each a fragment carrying its rules and forms; the saved detail is deleted from its own form.</summary>
+    <Fact>
+    Public Sub RateBookDetailsOpenInPlaceWithTheirRules()
+        Dim tag = TestData.UniqueText()
+        Dim book = Regex.Match(Site.Post("/Setup/RateBook/Create?parentId=0", "ProviderID", "", "Name", "Book " & tag), "/Setup/RateBook/Edit/(\d+)\?").Groups(1).Value
+        Dim description = Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", "Care " & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
+        Dim detail = SendInPlace(Site.GetPage("/Setup/RateBook"), "NewDetail", "RateBookID", book, "RateBookDetailID", "0", "RateBookDetailDisplay", "1", "DescriptionID", description)
+        Dim sheet = SendInPlace(detail, "NewRateSheet")
+        Assert.Contains("A valid effective date is required.", WebUtility.HtmlDecode(Regex.Match(sheet, "data-rules=""([^""]*)""").Groups(1).Value))
+        Dim saved = SendInPlace(sheet, "CreateDetailRate", "Mode", "Add", "NewEffectiveDate", "01/01/2036", "CopyingRates", "false")
+        Dim detailID = AttendanceFeeData.Scalar($"SELECT ""RateBookDetailID"" FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}").ToString()
+        Assert.Contains("name=""RateBookDetailID"" value=""" & detailID & """", saved)
+        Assert.All({detail, sheet, saved}, Sub(fragment) Assert.DoesNotContain("<html", fragment))
+        Assert.Contains("""validate"":true", SendInPlace(saved, "DeleteDetailRate"))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
+    End Sub
+
     ''' <summary>J313: a description that a rate book detail uses is refused; one that none uses is deleted, though a
     ''' detail's own ID is the same number.</summary>
     <Fact>
@@ -291,6 +309,20 @@ Public Class SetupScreenTests
     End Function
 
     ''' <summary>The form's action, where its fields are posted.</summary>
+    ''' <summary>A rate book form that the page (or a fragment) opens in place (data-call), sent as care.js sends it: its
+    ''' fields, the given ones typed in.</summary>
+    Private Function SendInPlace(page As String, action As String, ParamArray typed As String()) As String
+        Dim form = Regex.Match(page, "<form data-call method=""(\w+)"" action=""/Setup/RateBook/" & action & """>(.*?)</form>", RegexOptions.Singleline)
+        Assert.True(form.Success, action & " is not opened in place: " & page)
+        Dim fields As New List(Of String)
+        For Each input As Match In Regex.Matches(form.Groups(2).Value, "name=""(\w+)"" value=""([^""]*)""")
+            Dim i = Array.IndexOf(typed, input.Groups(1).Value)
+            fields.AddRange({input.Groups(1).Value, If(i >= 0, typed(i + 1), WebUtility.HtmlDecode(input.Groups(2).Value))})
+        Next
+        Dim path = "/Setup/RateBook/" & action
+        Return If(form.Groups(1).Value = "get", Site.GetPage(path & "?" & SiteFixture.Form(fields.ToArray())), Site.Post(path, fields.ToArray()))
+    End Function
+
     Private Shared Function FormAction(page As String) As String
         Return WebUtility.HtmlDecode(Regex.Match(page, "<form method=""post"" action=""([^""]*)"">").Groups(1).Value)
     End Function
