@@ -16,5 +16,12 @@
     %>
     <h2><%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
     <p><a href="<%= Url.Action("Add", New With {.parentId = ViewData("parentId")}) %>">Add</a></p>
-    <% Html.RenderAction(content, values) %>
+    <% Html.RenderAction(content, values)
+       ' An effective date's list: the controller's own add and edit for that date (AddRank, EditRank, AddFee ...) and
+       ' the deletion of that date's schedule (DeleteRankSchedule ..., called in place), their fields from the ViewData values of their names.
+       If action = "ListByEffectiveDate" Then
+           For Each other In ViewContext.Controller.GetType().GetMethods().Where(Function(m) m.GetParameters().Any(Function(q) q.Name = "EffectiveDate") AndAlso System.Text.RegularExpressions.Regex.IsMatch(m.Name, "^((Add|Edit).+|Delete.+Schedule)$")).Select(Function(m) m.Name).Distinct()
+               Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", other}, {"FormMethod", If(other.StartsWith("Delete"), "post", "get")}, {"FormCall", other.StartsWith("Delete")}})
+           Next
+       End If %>
 </asp:Content>
