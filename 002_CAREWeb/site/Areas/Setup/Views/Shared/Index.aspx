@@ -8,11 +8,13 @@
     <% If ViewContext.Controller.GetType().GetMethod("ShowSearch") IsNot Nothing Then Html.RenderPartial("_Search") %>
     <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
     <%
-        ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy.
-        For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")))
+        ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy;
+        ' a form it opens in place (OpenRMRDescription).
+        For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")) OrElse n.StartsWith("Open"))
             Dim form = New ViewDataDictionary(ViewData)
             form("FormAction") = other
             form("FormMethod") = "get"
+            If other.StartsWith("Open") Then form("FormCall") = True
             Html.RenderPartial("_ActionForm", Nothing, form)
         Next
     %>
