@@ -8,14 +8,14 @@
     <% If ViewContext.Controller.GetType().GetMethod("ShowSearch") IsNot Nothing Then Html.RenderPartial("_Search") %>
     <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
     <%
-        ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy;
-        ' a form it opens in place (OpenRMRDescription).
-        For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")) OrElse n.StartsWith("Open"))
+        ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy.
+        For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")))
             Dim form = New ViewDataDictionary(ViewData)
             form("FormAction") = other
             form("FormMethod") = "get"
-            If other.StartsWith("Open") Then form("FormCall") = True
             Html.RenderPartial("_ActionForm", Nothing, form)
         Next
+        ' A screen's further forms (its folder's _MoreForms).
+        If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreForms").View IsNot Nothing Then Html.RenderPartial("_MoreForms")
     %>
 </asp:Content>
