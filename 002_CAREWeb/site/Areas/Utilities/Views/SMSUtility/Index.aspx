@@ -7,11 +7,16 @@
         <label for="DivisionID">Division ID</label> <input type="text" id="DivisionID" name="DivisionID" />
         <label for="ZipCode">Zip code</label> <input type="text" id="ZipCode" name="ZipCode" />
         <label for="IncludeEmergencyContacts">Emergency contacts</label> <select id="IncludeEmergencyContacts" name="IncludeEmergencyContacts"><option value="0">No</option><option value="1">Yes</option></select>
-        <input type="hidden" name="LanguageID" value="" />
+        <label for="LanguageID">Language ID</label> <input type="text" id="LanguageID" name="LanguageID" />
+        Its templates: <span data-fill="<%= Url.Action("RequerySMSTemplatesByLanguage") %>" data-get data-key="docs" data-on="LanguageID"></span>
         <input type="button" id="Find" value="Find" />
     </form>
     <p><label for="Template">Template</label> <select id="Template"><option value=""></option></select></p>
     <% Html.RenderPartial("_SendForm", New List(Of CAREData.SMSUtility_lstFamilyProvider_Result)) %>
+    <%-- The worklist of families (SetFamilyList for a specialist's families, or cleared). --%>
+    <% For Each a In {"SetFamilyList", "ClearFamilyList"}
+           Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", a}})
+       Next %>
     <script type="text/javascript">
         // The contacts matching the criteria come from the Filter JSON action.
         // The templates of the chosen kind come from RequerySMSTemplates; picking one puts its text in the message.

@@ -9,6 +9,7 @@
            Maximum active users: <span id="MaxActiveUsers"><%= Html.Encode(ViewData("MaxActiveUsers")) %></span> |
            Current active users: <span id="CurrentActiveUsers"><%= Html.Encode(ViewData("CurrentActiveUsers")) %></span></p>
     </form>
+    <form data-call method="get" action="<%= Url.Action("MaxActiveUsersReached") %>"><input type="submit" value="Maximum active users reached?" /></form>
     <h3>Groups</h3>
     <% Dim shown As String = If(String.IsNullOrEmpty(Request.QueryString("groupName")), ViewData("Group"), Request.QueryString("groupName")) %>
     <form method="get" action="<%= Url.Action("Index") %>">

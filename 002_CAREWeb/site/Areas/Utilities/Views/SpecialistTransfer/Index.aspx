@@ -19,5 +19,9 @@
         <p><label for="ToSpecialist">To specialist</label> <select id="ToSpecialist" name="ToSpecialist"></select>
            <input type="submit" value="Transfer" /></p>
     </form>
+    <%-- The worklist of families that Transfer reads: set for a specialist's families (SetFamilyList) or cleared. --%>
+    <% For Each a In {"SetFamilyList", "ClearFamilyList"}
+           Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", a}})
+       Next %>
     <% Html.RenderPartial("_TransferScript") %>
 </asp:Content>

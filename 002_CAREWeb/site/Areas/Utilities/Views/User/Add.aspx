@@ -4,6 +4,7 @@
     <form method="post" action="<%= Url.Action("Create") %>">
         <% Html.RenderPartial("_UserFields", Model) %>
         <p><label for="Password">Password</label> <%= Html.Password("Password") %>
+           strength <span data-fill="<%= Url.Action("PasswordStrength") %>" data-get data-key="pswdStrength" data-on="Password" data-with='{"password":"Password"}'></span>
            <% If ViewData("RequireStrongPswd") Then %>(a strong password is required)<% End If %></p>
         <input type="submit" value="Add" />
     </form>
