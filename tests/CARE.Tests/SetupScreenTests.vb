@@ -165,6 +165,8 @@ Public Class SetupScreenTests
         Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Edit", "DistrictID", id, "DistrictName", name & "E")
         Assert.Contains("<td>" & name & "E</td>", Site.GetPage("/Setup/SchoolDistrict/Search?id=&Name=" & Uri.EscapeDataString(name)))
 
+        ' J321: the school's form shows the district's name as its ID is typed.
+        Assert.Contains("""name"":""" & name & "E""", Fill(Site.GetPage("/Setup/School/Add"), "SchoolDistrictID", id))
         ' J322: the district goes with its own vacation.
         AttendanceFeeData.Execute("INSERT INTO ""tlkpSchoolDistrictVacation"" (""SchoolDistrictID"", ""Description"") VALUES (@p0, 'Break')", CInt(id))
         Site.Post("/Setup/SchoolDistrict/DeleteSchoolDistrict", "DistrictID", id)
@@ -177,16 +179,18 @@ Public Class SetupScreenTests
     Public Sub RankScheduleIsCopiedToAnotherEffectiveDate()
         Dim source = New Date(2000 + DateTime.Now.Second Mod 50, 1, 1)
         Dim destination = source.AddMonths(6)
-        Dim add = Site.GetPage("/Setup/Rank/AddRank?EffectiveDate=" & source.ToString("MM/dd/yyyy"))
-        Assert.Contains("value=""" & source.ToString("MM/dd/yyyy") & """", add)
+        ' The date's list offers its add (AddRank) and the deletion of its schedule (DeleteRankSchedule, in place).
+        Dim List = Function(effective As Date) Site.GetPage("/Setup/Rank/ListByEffectiveDate?parentId=0&EffectiveDate=" & effective.ToString("MM/dd/yyyy"))
+        Dim add = SendForm(List(source), "Rank/AddRank", False)
+        Assert.Contains("value=""" & source.ToString("MM/dd/yyyy") & " 00:00:00""", add)
         Site.Post(FormAction(add), "EffectiveDate", source.ToString("MM/dd/yyyy"), "FamilySize", "7", "FamilyIncome", "4321", "Percentile", "5", "Value", "2")
 
         Site.Post("/Setup/Rank/CopyRankSchedule", "SourceDate", source.ToString("MM/dd/yyyy"), "DestinationDate", destination.ToString("MM/dd/yyyy"))
         Assert.Contains("<td>4321.0000</td>", Site.GetPage("/Setup/Rank/ListByEffectiveDate?EffectiveDate=" & destination.ToString("MM/dd/yyyy")))
 
         For Each effective In {source, destination}
-            Site.Post("/Setup/Rank/DeleteRankSchedule", "EffectiveDate", effective.ToString("MM/dd/yyyy"))
-            Assert.DoesNotContain("<td>4321.0000</td>", Site.GetPage("/Setup/Rank/ListByEffectiveDate?EffectiveDate=" & effective.ToString("MM/dd/yyyy")))
+            Assert.Equal("The entry was successfully deleted.", SendForm(List(effective), "Rank/DeleteRankSchedule", True))
+            Assert.DoesNotContain("<td>4321.0000</td>", List(effective))
         Next
     End Sub
 
@@ -217,15 +221,27 @@ Public Class SetupScreenTests
         Dim tag = TestData.UniqueText()
         Dim book = Regex.Match(Site.Post("/Setup/RateBook/Create?parentId=0", "ProviderID", "", "Name", "Book " & tag), "/Setup/RateBook/Edit/(\d+)\?").Groups(1).Value
         Dim description = Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", "Care " & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
-        Dim detail = SendInPlace(Site.GetPage("/Setup/RateBook"), "NewDetail", "RateBookID", book, "RateBookDetailID", "0", "RateBookDetailDisplay", "1", "DescriptionID", description)
-        Dim sheet = SendInPlace(detail, "NewRateSheet")
+        Dim detail = SendForm(Site.GetPage("/Setup/RateBook"), "RateBook/NewDetail", True, "RateBookID", book, "RateBookDetailID", "0", "RateBookDetailDisplay", "1", "DescriptionID", description)
+        Dim sheet = SendForm(detail, "RateBook/NewRateSheet", True)
         Assert.Contains("A valid effective date is required.", WebUtility.HtmlDecode(Regex.Match(sheet, "data-rules=""([^""]*)""").Groups(1).Value))
-        Dim saved = SendInPlace(sheet, "CreateDetailRate", "Mode", "Add", "NewEffectiveDate", "01/01/2036", "CopyingRates", "false")
+        Dim saved = SendForm(sheet, "RateBook/CreateDetailRate", True, "Mode", "Add", "NewEffectiveDate", "01/01/2036", "CopyingRates", "false")
         Dim detailID = AttendanceFeeData.Scalar($"SELECT ""RateBookDetailID"" FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}").ToString()
         Assert.Contains("name=""RateBookDetailID"" value=""" & detailID & """", saved)
         Assert.All({detail, sheet, saved}, Sub(fragment) Assert.DoesNotContain("<html", fragment))
-        Assert.Contains("""validate"":true", SendInPlace(saved, "DeleteDetailRate"))
+        Assert.Contains("""validate"":true", SendForm(saved, "RateBook/DeleteDetailRate", True))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
+    End Sub
+
+    ''' <summary>J315: the market rate page opens its new description form in place, and a description's list of a date
+    ''' deletes that date's schedule in place.</summary>
+    <Fact>
+    Public Sub MarketRateDescriptionIsMadeInPlaceAndADatesScheduleDeleted()
+        Dim name = "RMR " & TestData.UniqueText()
+        Dim form = SendForm(Site.GetPage("/Setup/RegionalMarketRate"), "RegionalMarketRate/OpenRMRDescription", True)
+        SendForm(form, "RegionalMarketRate/CreateDescription", True, "Description", name)
+        Dim id = AttendanceFeeData.Scalar("SELECT ""RMRDescriptionID"" FROM ""tlkpRMRDescription"" WHERE ""RMRDescription"" = @p0", name).ToString()
+        Dim list = Site.GetPage("/Setup/RegionalMarketRate/ListByEffectiveDate?parentId=0&DescriptionID=" & id & "&ProviderTypeID=0&AgeBracketID=0&CareTimeID=0&RateTypeID=0&IsNew=false&EffectiveDate=01/01/2032")
+        Assert.Equal("The entry was successfully deleted.", SendForm(list, "RegionalMarketRate/DeleteRMRSchedule", True))
     End Sub
 
     ''' <summary>J313: a description that a rate book detail uses is refused; one that none uses is deleted, though a
@@ -255,14 +271,34 @@ Public Class SetupScreenTests
     Public Sub AVacationAddedFromItsTemplateLandsUnderIt()
         Dim tag = TestData.UniqueText()
         Dim template = Regex.Match(Site.Post("/Setup/SchoolTrackTemplate/Create?parentId=0", "Name", "Track " & tag), "/Setup/SchoolTrackTemplate/Edit/(\d+)\?").Groups(1).Value
-        Dim add = Site.GetPage("/Setup/SchoolTrackVacationTemplate/AddVacationTemplate?TemplateID=" & template)
+        ' J328: the vacation templates' page adds a template's vacation (AddVacationTemplate) and lists them in place.
+        Dim index = Site.GetPage("/Setup/SchoolTrackVacationTemplate")
+        Dim add = SendForm(index, "SchoolTrackVacationTemplate/AddVacationTemplate", False, "TemplateID", template)
         Assert.Contains("name=""SchoolTrackTemplateID"" type=""text"" value=""" & template & """", add)
         Site.Post(FormAction(add), Filled(add, tag, "Break " & tag))
-        Assert.Contains("Break " & tag, Site.GetPage("/Setup/SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID?TemplateID=" & template))
+        Assert.Contains("Break " & tag, SendForm(index, "SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID", True, "TemplateID", template))
+        ' J325, J326: a track's form shows its template's name as typed; the templates' page finds them in place.
+        Assert.Contains("""name"":""Track " & tag, Fill(Site.GetPage("/Setup/SchoolTrack/Add"), "SchoolTrackTemplateID", template))
+        Dim search = SendForm(Site.GetPage("/Setup/SchoolTrackTemplate"), "SchoolTrackTemplate/SearchCriteria", True)
+        Assert.Contains("""name"":""Track " & tag, SendForm(search, "SchoolTrackTemplate/Search", True, "Name", "Track " & tag))
         ' J326: the template goes with its vacations.
         Site.Post("/Setup/SchoolTrackTemplate/Delete/" & template)
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpTemplateSchoolTrack"" WHERE ""TemplateSchoolTrackID"" = @p0) + " &
             "(SELECT count(*) FROM ""tlkpTemplateSchoolTrackVacation"" WHERE ""TemplateSchoolTrackID"" = @p0)", CInt(template))))
+    End Sub
+
+    ''' <summary>J330, J301: the specialists' page lists a display's specialists in place and opens a specialist's worker
+    ''' numbers, showing its active one as its ID is typed; the program group's form names the report format typed.</summary>
+    <Fact>
+    Public Sub SpecialistPageOpensItsListsAndWorkerNumbers()
+        ' An inactive specialist (display 1), first of the list by its name.
+        Dim name = "Aaa" & TestData.UniqueText()
+        Dim id = Regex.Match(Site.Post("/Setup/Specialist/Create?parentId=0", "FirstName", "Ann", "LastName", name, "AgencyID", "1", "Active", "false"), "/Setup/Specialist/Edit/(\d+)\?").Groups(1).Value
+        Dim index = Site.GetPage("/Setup/Specialist")
+        Assert.Contains(name, SendForm(index, "Specialist/SpecialistListContent", True, "Display", "1"))
+        Assert.Contains("""WorkerNumber"":", Fill(index, "ID", id))
+        Assert.Contains("/Setup/SpecialistWorkerNumber?parentId=" & id, SendForm(index, "Specialist/WorkNumbers", False, "ID", id))
+        Assert.Contains("""name"":", Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
     End Sub
 
     <Fact>
@@ -309,18 +345,30 @@ Public Class SetupScreenTests
     End Function
 
     ''' <summary>The form's action, where its fields are posted.</summary>
-    ''' <summary>A rate book form that the page (or a fragment) opens in place (data-call), sent as care.js sends it: its
-    ''' fields, the given ones typed in.</summary>
-    Private Function SendInPlace(page As String, action As String, ParamArray typed As String()) As String
-        Dim form = Regex.Match(page, "<form data-call method=""(\w+)"" action=""/Setup/RateBook/" & action & """>(.*?)</form>", RegexOptions.Singleline)
-        Assert.True(form.Success, action & " is not opened in place: " & page)
+    ''' <summary>A form of a setup page (or of a fragment that it opened in place, data-call), sent as the browser or
+    ''' care.js sends it: its fields, the given ones typed in.</summary>
+    Private Function SendForm(page As String, action As String, inPlace As Boolean, ParamArray typed As String()) As String
+        Dim form = Regex.Match(page, "<form" & If(inPlace, " data-call", "") & "(?: novalidate=""novalidate"")? method=""(\w+)"" action=""/Setup/" & action & """>(.*?)</form>", RegexOptions.Singleline)
+        Assert.True(form.Success, action & " is not on the page: " & page)
         Dim fields As New List(Of String)
         For Each input As Match In Regex.Matches(form.Groups(2).Value, "name=""(\w+)"" value=""([^""]*)""")
             Dim i = Array.IndexOf(typed, input.Groups(1).Value)
             fields.AddRange({input.Groups(1).Value, If(i >= 0, typed(i + 1), WebUtility.HtmlDecode(input.Groups(2).Value))})
         Next
-        Dim path = "/Setup/RateBook/" & action
+        Dim path = "/Setup/" & action
         Return If(form.Groups(1).Value = "get", Site.GetPage(path & "?" & SiteFixture.Form(fields.ToArray())), Site.Post(path, fields.ToArray()))
+    End Function
+
+    ''' <summary>What a page's data helper (care.js data-fill) answers when its fields are typed: the element whose data-on
+    ''' names the first field calls its address with the values, each under the name its data-with gives.</summary>
+    Private Function Fill(page As String, ParamArray typed As String()) As String
+        Dim helper = Regex.Matches(page, "data-fill=""([^""]+)""[^>]*? data-on=""([^""]*)""(?: data-with='([^']*)')?").Cast(Of Match)().First(Function(m) m.Groups(2).Value.Split(" "c).Contains(typed(0)))
+        Dim query As New List(Of String)
+        For i = 0 To typed.Length - 2 Step 2
+            Dim named = Regex.Match(helper.Groups(3).Value, """(\w+)"":""" & typed(i) & """").Groups(1).Value
+            query.AddRange({If(named = "", typed(i), named), typed(i + 1)})
+        Next
+        Return Site.GetPage(WebUtility.HtmlDecode(helper.Groups(1).Value) & "?" & SiteFixture.Form(query.ToArray()))
     End Function
 
     Private Shared Function FormAction(page As String) As String

@@ -68,6 +68,8 @@ Public Class UtilitiesScreenTests
         Assert.Contains("src=""/Scripts/care.js""", page)
         Assert.Contains("<form data-call method=""get"" action=""/Utilities/Group/NewGroup"">", page)
         Assert.Contains("<form data-call method=""get"" action=""/Utilities/Group/CopyGroupRights"">", page)
+        Assert.Contains("<form data-call method=""get"" action=""/Utilities/Security/MaxActiveUsersReached"">", page)
+        Assert.Contains("""maxActiveUsersReached"":", Site.GetPage("/Utilities/Security/MaxActiveUsersReached"))
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Security/UserSettings""><input type=""hidden"" name=""id"" value=""{userID}"" />", page)
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Group/Edit""><input type=""hidden"" name=""Id"" value=""{groupID}"" />", page)
         ' A name another group has is refused on New and Edit: each form names GroupExists, which care.js calls before it posts.
@@ -147,6 +149,8 @@ Public Class UtilitiesScreenTests
         Assert.Contains("lock" & logon, Site.GetPage("/Utilities/User/Show/" & userID))
         Site.Post("/Utilities/User/DeleteLock", "Items", "lock" & logon, "SelectedUserID", userID.ToString())
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tsysLock"" WHERE ""UserID"" = @p0", userID))
+        ' The new user's form shows the typed password's strength.
+        Assert.Matches("^\{""pswdStrength"":[1-9]", Fill(Site.GetPage("/Utilities/User/Add"), "Password", "Passw0rd!x"))
     End Sub
 
     <Fact>
@@ -209,6 +213,12 @@ Public Class UtilitiesScreenTests
         Dim phone = "555" & New Random().Next(2000000, 9999999).ToString()
         Dim familyID = NewFamily(phone, 1)
         Assert.Contains("<option value=""" & familyID & "-02"">", Site.GetPage("/Utilities/SMSUtility/Criteria?ObjectTypeID=0&ObjectID=" & familyID))
+        ' The page shows a language's texts, and sets and clears the families' worklist in place.
+        Dim page = Site.GetPage("/Utilities/SMSUtility")
+        Assert.Contains("""docs"":{", Fill(page, "LanguageID", "1", "ObjectTypeID", "0"))
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/SetFamilyList"">", page)
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/ClearFamilyList"">", page)
+        Assert.Equal("True", Site.Post("/Utilities/SMSUtility/ClearFamilyList"))
     End Sub
 
     <Fact>
@@ -255,7 +265,11 @@ Public Class UtilitiesScreenTests
                                   "SELECT greatest(max(""PropertyID""), 10) + 1, 1, @p0, @p0 FROM ""tlkpProperty"" RETURNING ""PropertyID""", "Label" & controlName))
         Assert.Contains(controlName, Site.GetPage("/Utilities/CustomProperties/GetObjectControlsForObject?ObjectControlID=" & Sql("SELECT ""ObjectID"" FROM ""tlkpObjectControl"" WHERE ""ObjectControlID"" = @p0", controlID).ToString()))
         Site.Post("/Utilities/CustomProperties/Create?ObjectControlID=" & controlID, "PropertyID", propertyID.ToString(), "PropertyValue", "Shown label", "PropertyValue", "True")
-        Assert.Contains("Shown label", Site.GetPage("/Utilities/CustomProperties/ListContent?objectControlID=" & controlID))
+        Dim list = Site.GetPage("/Utilities/CustomProperties/ListContent?objectControlID=" & controlID)
+        Assert.Contains("Shown label", list)
+        ' Each property asks in place whether it is one of the system's own (SystemProperty): this one is not.
+        Dim systemProperty = Regex.Match(list, "<form data-call method=""get"" action=""([^""]+/SystemProperty)""><input type=""hidden"" name=""ObjectControlPropertyID"" value=""(\d+)""")
+        Assert.Equal("False", Site.GetPage(systemProperty.Groups(1).Value & "?ObjectControlPropertyID=" & systemProperty.Groups(2).Value))
     End Sub
 
     <Fact>
@@ -265,7 +279,12 @@ Public Class UtilitiesScreenTests
         Dim toID = NewSpecialist()
         Sql("INSERT INTO ""tlnkFamilySpecialist"" (""FamilyID"", ""SpecialistID"", ""PrimarySpecialist"") VALUES (@p0, @p1, true)", familyID, fromID)
         ' The page's transfer form is called from the page (the action answers a Boolean).
-        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/Transfer"" id=""TransferForm"">", Site.GetPage("/Utilities/SpecialistTransfer"))
+        Dim page = Site.GetPage("/Utilities/SpecialistTransfer")
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/Transfer"" id=""TransferForm"">", page)
+        ' The worklist is set for a specialist's families and cleared in place.
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/SetFamilyList"">", page)
+        Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/ClearFamilyList"">", page)
+        Assert.Equal("True", Site.Post("/Utilities/SpecialistTransfer/SetFamilyList", "SpecialistID", fromID.ToString(), "TermOption", "0", "TypeID", "1"))
         Assert.Contains("""ID"":" & familyID, Site.GetPage("/Utilities/SpecialistTransfer/ReinitializeFamilyList?SpecialistID=" & fromID & "&TermOption=0&TermDate=&TypeID=1"))
         Assert.Equal("True", Site.Post("/Utilities/SpecialistTransfer/Transfer", "FromSpecialist", fromID.ToString(), "ToSpecialist", toID.ToString(), "IDs", familyID.ToString(), "TypeID", "1"))
         Assert.Equal(toID, CInt(Sql("SELECT ""SpecialistID"" FROM ""tlnkFamilySpecialist"" WHERE ""FamilyID"" = @p0", familyID)))
@@ -280,6 +299,8 @@ Public Class UtilitiesScreenTests
                                      "RETURNING ""ProgramID""", "Program " & TestData.UniqueText())
         Dim fromID = program(), toID = program()
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
+        ' The pair's form shows the two programs' names as their IDs are typed.
+        Assert.Contains("""newProgramName"":""Program ", Fill(Site.GetPage("/Utilities/ProgramTransfer/Add"), "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString()))
         Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
         Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
@@ -428,6 +449,18 @@ Public Class UtilitiesScreenTests
             "VALUES (@p0, false, false, false, false, @p1, false, false, false, false, false, false, true, 'Test', @p2, @p3, true)",
             familyID, divisionID, "Family" & familyID, If(cellPhone, CObj(DBNull.Value)))
         Return familyID
+    End Function
+
+    ''' <summary>What a page's data helper (care.js data-fill) answers when its fields are typed: the element whose data-on
+    ''' names the first field calls its address with the values, each under the name its data-with gives.</summary>
+    Private Function Fill(page As String, ParamArray typed As String()) As String
+        Dim helper = Regex.Matches(page, "data-fill=""([^""]+)""[^>]*? data-on=""([^""]*)""(?: data-with='([^']*)')?").Cast(Of Match)().First(Function(m) m.Groups(2).Value.Split(" "c).Contains(typed(0)))
+        Dim query As New List(Of String)
+        For i = 0 To typed.Length - 2 Step 2
+            Dim named = Regex.Match(helper.Groups(3).Value, """(\w+)"":""" & typed(i) & """").Groups(1).Value
+            query.AddRange({If(named = "", typed(i), named), typed(i + 1)})
+        Next
+        Return Site.GetPage(WebUtility.HtmlDecode(helper.Groups(1).Value) & "?" & SiteFixture.Form(query.ToArray()))
     End Function
 
     Private Function NewSpecialist() As Integer
