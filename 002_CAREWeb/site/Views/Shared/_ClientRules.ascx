@@ -6,9 +6,5 @@
        Dim range = TryCast(r, CAREData.ModelValidation.ValidationRangeBase)
        rules.Add(New With {.Kind = r.GetType().Name, r.Field, .ComparisonField = If(range Is Nothing, Nothing, range.ComparisonField), r.Message})
    Next %>
-<% If ViewData("FragmentRules") IsNot Nothing Then ' A fragment opened in place carries its rules for its own forms. %>
-<span hidden="hidden" data-rules="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(rules)) %>"></span>
-<% Else %>
 <script type="text/javascript">var careRules = <%= Newtonsoft.Json.JsonConvert.SerializeObject(rules, New Newtonsoft.Json.JsonSerializerSettings With {.StringEscapeHandling = Newtonsoft.Json.StringEscapeHandling.EscapeHtml}) %>;</script>
 <script type="text/javascript" src="<%= Url.Content("~/Scripts/care.js") %>"></script>
-<% End If %>
