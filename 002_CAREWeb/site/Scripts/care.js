@@ -11,9 +11,8 @@
 //    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
-//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items (or option
-//    markup), a field's value or a block's content from the answer, or from its key data-key. data-get,
-//    data-with as for checks. A form within a fragment opened in place is checked against the fragment's rules.
+//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items, a field's
+//    value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -231,8 +230,7 @@ var care = (function () {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
-            if (el.tagName === "SELECT" && typeof v === "string") el.innerHTML = v;
-            else if (el.tagName === "SELECT") {
+            if (el.tagName === "SELECT") {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
                 (Array.isArray(v) ? v : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
@@ -267,9 +265,7 @@ var care = (function () {
         var form = e.target;
         if (e.defaultPrevented) return;
         // A form marked novalidate (a search) is not checked against the rules of the records it finds.
-        // A form within a fragment opened in place: that fragment's rules (data-rules, Views/Shared/_ClientRules).
-        var box = form.closest(".care-outcome"), own = box && box.querySelector(":scope > li > [data-rules]");
-        var messages = form.noValidate ? [] : check(own ? JSON.parse(own.getAttribute("data-rules")) : window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
+        var messages = form.noValidate ? [] : check(window.careRules, function (f) { return fieldValues(form, f); }, function (f) {
             return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
         });
         show(form, messages, "errors");
