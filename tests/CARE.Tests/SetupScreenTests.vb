@@ -232,6 +232,20 @@ Public Class SetupScreenTests
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
     End Sub
 
+    ''' <summary>J330, J301: the specialists' page lists a display's specialists in place and opens a specialist's worker
+    ''' numbers, showing its active one as its ID is typed; the program group's form names the report format typed.</summary>
+    <Fact>
+    Public Sub SpecialistPageOpensItsListsAndWorkerNumbers()
+        ' An inactive specialist (display 1), first of the list by its name.
+        Dim name = "Aaa" & TestData.UniqueText()
+        Dim id = Regex.Match(Site.Post("/Setup/Specialist/Create?parentId=0", "FirstName", "Ann", "LastName", name, "AgencyID", "1", "Active", "false"), "/Setup/Specialist/Edit/(\d+)\?").Groups(1).Value
+        Dim index = Site.GetPage("/Setup/Specialist")
+        Assert.Contains(name, SendForm(index, "Specialist/SpecialistListContent", True, "Display", "1"))
+        Assert.Contains("""WorkerNumber"":", Fill(index, "ID", id))
+        Assert.Contains("/Setup/SpecialistWorkerNumber?parentId=" & id, SendForm(index, "Specialist/WorkNumbers", False, "ID", id))
+        Assert.Contains("""name"":", Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
+    End Sub
+
     ''' <summary>J315: the market rate page opens its new description form in place, and a description's list of a date
     ''' deletes that date's schedule in place.</summary>
     <Fact>
@@ -285,20 +299,6 @@ Public Class SetupScreenTests
         Site.Post("/Setup/SchoolTrackTemplate/Delete/" & template)
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpTemplateSchoolTrack"" WHERE ""TemplateSchoolTrackID"" = @p0) + " &
             "(SELECT count(*) FROM ""tlkpTemplateSchoolTrackVacation"" WHERE ""TemplateSchoolTrackID"" = @p0)", CInt(template))))
-    End Sub
-
-    ''' <summary>J330, J301: the specialists' page lists a display's specialists in place and opens a specialist's worker
-    ''' numbers, showing its active one as its ID is typed; the program group's form names the report format typed.</summary>
-    <Fact>
-    Public Sub SpecialistPageOpensItsListsAndWorkerNumbers()
-        ' An inactive specialist (display 1), first of the list by its name.
-        Dim name = "Aaa" & TestData.UniqueText()
-        Dim id = Regex.Match(Site.Post("/Setup/Specialist/Create?parentId=0", "FirstName", "Ann", "LastName", name, "AgencyID", "1", "Active", "false"), "/Setup/Specialist/Edit/(\d+)\?").Groups(1).Value
-        Dim index = Site.GetPage("/Setup/Specialist")
-        Assert.Contains(name, SendForm(index, "Specialist/SpecialistListContent", True, "Display", "1"))
-        Assert.Contains("""WorkerNumber"":", Fill(index, "ID", id))
-        Assert.Contains("/Setup/SpecialistWorkerNumber?parentId=" & id, SendForm(index, "Specialist/WorkNumbers", False, "ID", id))
-        Assert.Contains("""name"":", Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
     End Sub
 
     <Fact>

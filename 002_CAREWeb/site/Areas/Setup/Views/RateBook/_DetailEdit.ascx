@@ -2,7 +2,7 @@
 <%-- One rate book detail, opened in place with its rules: its rates for an effective date (RateBookDetailRate), a new
      effective date's rates (CreateDetailRate, NewRateSheet), a copy of its rates (CopyRateBookDetail), its rates to
      delete (RateBookDetailDeletionList), its inactive date (UpdateRateBookDetail, AdvanceSetting); deleting it (DeleteDetailRate). --%>
-<% Html.RenderPartial("_ClientRules", New ViewDataDictionary(ViewData) From {{"FragmentRules", True}})
+<% ViewData("FormRules") = True
    Dim fields = New ViewDataDictionary(ViewData)
    fields("FieldsReadOnly") = True
    Html.RenderPartial("_Fields", Model, fields)

@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%-- A new rate sheet for a detail, opened in place with its rules: an effective date's rates, new or copied (CreateDetailRate). --%>
-<% Html.RenderPartial("_ClientRules", New ViewDataDictionary(ViewData) From {{"FragmentRules", True}})
+<% ViewData("FormRules") = True
    ViewData("RateBookDetailDisplay") = ViewData("RateDisplay")
    ViewData("FormCall") = True
    ViewData("FormAction") = "CreateDetailRate" : Html.RenderPartial("_ActionForm") %>
