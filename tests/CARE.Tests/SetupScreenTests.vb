@@ -348,7 +348,7 @@ Public Class SetupScreenTests
     ''' <summary>A form of a setup page (or of a fragment that it opened in place, data-call), sent as the browser or
     ''' care.js sends it: its fields, the given ones typed in.</summary>
     Private Function SendForm(page As String, action As String, inPlace As Boolean, ParamArray typed As String()) As String
-        Dim form = Regex.Match(page, "<form" & If(inPlace, " data-call", "") & "(?: novalidate=""novalidate"")? method=""(\w+)"" action=""/Setup/" & action & """>(.*?)</form>", RegexOptions.Singleline)
+        Dim form = Regex.Match(page, "<form" & If(inPlace, " data-call", "") & "(?: novalidate=""novalidate"")? method=""(\w+)"" action=""/Setup/" & action & """[^>]*>(.*?)</form>", RegexOptions.Singleline)
         Assert.True(form.Success, action & " is not on the page: " & page)
         Dim fields As New List(Of String)
         For Each input As Match In Regex.Matches(form.Groups(2).Value, "name=""(\w+)"" value=""([^""]*)""")
