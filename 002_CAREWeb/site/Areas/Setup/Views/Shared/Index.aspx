@@ -15,5 +15,7 @@
             form("FormMethod") = "get"
             Html.RenderPartial("_ActionForm", Nothing, form)
         Next
+        ' A screen's further forms (its folder's _MoreForms).
+        If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreForms").View IsNot Nothing Then Html.RenderPartial("_MoreForms")
     %>
 </asp:Content>
