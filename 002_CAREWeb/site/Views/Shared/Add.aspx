@@ -1,7 +1,9 @@
 <%@ Page Title="Add" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Add <%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
-    <form method="post" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>">
+    <% ' The checks that the save depends on (care.js), where the screen's folder names them in its _Checks.
+       Dim checks = If(ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_Checks").View Is Nothing, "", " data-checks='" & Html.Partial("_Checks").ToString().Trim() & "'") %>
+    <form method="post" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>"<%= checks %>>
         <%
             ' An Add that renders no record (AddVacationTemplate) shows a blank one of the controller's entity type.
             Dim record = Model

@@ -5,7 +5,8 @@
        Dim values = New RouteValueDictionary(ViewContext.RouteData.Values)
        values("parentId") = If(ViewData("parentId"), values("parentId"))
        If values("id") Is Nothing AndAlso Request.QueryString("id") IsNot Nothing Then values("id") = Request.QueryString("id") %>
-    <form method="post" action="<%= Url.Action("Update", values) %>">
+    <% Dim checks = If(ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_Checks").View Is Nothing, "", " data-checks='" & Html.Partial("_Checks").ToString().Trim() & "'") ' as on Add %>
+    <form method="post" action="<%= Url.Action("Update", values) %>"<%= checks %>>
         <% Html.RenderPartial("_Fields", Model)
            If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields") %>
         <input type="submit" value="Save" />
