@@ -4,4 +4,8 @@
     <h3>Specialists</h3>
     <p><a href="<%= Url.Action("Add", "FamilySpecialist", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilySpecialist", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <form data-call method="get" action="<%= Url.Action("SpecialistList", "FamilySpecialist", New With {.Area = "CaseManagement", .familyID = Model.ID}) %>">
+        <select name="SpecialistStatus"><option value="1">Active</option><option value="0">Inactive</option><option value="2">All</option></select>
+        <input type="submit" value="List the specialists" />
+    </form>
 </asp:Content>
