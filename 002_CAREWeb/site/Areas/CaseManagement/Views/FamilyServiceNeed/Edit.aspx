@@ -5,5 +5,9 @@
     <h3>Schedules</h3>
     <p><%= Html.ActionLink("Add a schedule", "AddSchedule", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID, .FamilyID = Model.FamilyID}, Nothing) %></p>
     <% Html.RenderAction("ListContent", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}) %>
+    <form method="get" action="<%= Url.Action("EditSchedule", "FamilyServiceNeedSchedule", New With {.parentId = Model.ID}) %>">
+        <select name="id"><% For Each s In Model.FamilyServiceNeedSchedules %><option value="<%= s.ID %>"><%= s.EffectiveDate.ToShortDateString() %></option><% Next %></select>
+        <input type="submit" value="Edit the schedule" />
+    </form>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>
