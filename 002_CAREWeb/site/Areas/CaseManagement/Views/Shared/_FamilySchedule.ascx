@@ -26,6 +26,10 @@
     <p><label for="Memo">Memo</label> <%= Html.TextBox("Memo", Model.Memo) %></p>
     <input type="submit" value="Save" />
 </form>
+<% If k = "School" Then ' A schedule left with no weekly hours is removed (ValidateSchoolSchedule); the lines read again from the saved schedule (RefreshTempSched). %>
+<form data-call method="get" action="<%= Url.Action("ValidateSchoolSchedule") & "?FamilyschoolScheduleID=" & Model.ID %>"><input type="submit" value="Done (a schedule of no hours is removed)" /></form>
+<form data-call method="get" action="<%= Url.Action("RefreshTempSched", ctl & "Detail") & "?ID=" & Model.ID %>"><input type="submit" value="Read the lines again from the saved schedule" /></form>
+<% End If %>
 <h4>Day and time lines</h4>
 <p><a href="<%= Url.Action("Add", ctl & "Detail") & "?" & schedKey & "=" & Model.ID %>">Add a line</a></p>
 <% Html.RenderAction("ListContent", ctl & "Detail", New RouteValueDictionary From {{schedKey, Model.ID}, {parentKey, parentID}}) %>
