@@ -9,7 +9,7 @@
         Html.RenderPartial("_Fields", Model, fields)
     %>
     <% If Model IsNot Nothing AndAlso Model.ID <> 0 Then %>
-    <form data-call method="post" action="<%= Url.Action("Post", New With {.QueueID = Model.ID}) %>"><input type="submit" value="Post" /></form>
+    <form data-call method="post" action="<%= Url.Action("Post", New With {.QueueID = Model.ID}) %>" data-checks='[{"url":"<%= Url.Action("ValidateFutureActivity") %>","get":true,"with":{"QueueID":"=<%= Model.ID %>"},"flag":"hasFutureActivity","message":"The family has activity after this plan."}]'><input type="submit" value="Post" /></form>
     <form data-call method="post" action="<%= Url.Action("Delete", New With {.id = Model.ID, .parentId = ViewData("parentId")}) %>"><input type="submit" value="Delete" /></form>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>
