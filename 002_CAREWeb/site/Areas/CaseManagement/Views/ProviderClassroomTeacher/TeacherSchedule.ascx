@@ -1,6 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%-- The teacher's weekly schedule (ProviderClassroomTeacherSchedule's list for the teacher), its weekly hours
      (updateHours), and a day's times copied to the week's other weekdays (CopyDay, once ValidateCopy finds a day). --%>
+<p><a href="<%= Url.Action("Add", "ProviderClassroomTeacherSchedule", New With {.id = CType(Nothing, Object), .parentId = ViewData("parentID")}) %>">Add a day</a></p>
 <% Html.RenderAction("ListContent", "ProviderClassroomTeacherSchedule", New With {.parentId = ViewData("parentID")}) %>
 <form data-call method="get" action="<%= Url.Action("updateHours", "ProviderClassroomTeacherSchedule", New With {.id = CType(Nothing, Object), .parentId = ViewData("parentID")}) %>"><input type="submit" value="Weekly hours" /></form>
 <form data-call method="get" action="<%= Url.Action("CopyDay", "ProviderClassroomTeacherSchedule", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>"
