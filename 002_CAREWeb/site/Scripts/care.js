@@ -8,10 +8,10 @@
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
 //    "ok": true where the answer says that all is well, "message": words for when the answer gives none}. They are
-//    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
+//    called in turn with the form's fields (a field's several values joined by commas) after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
-//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items, a field's
+//    of its form that data-on names (space-separated) changes: a list's choices from the answer's items (or id: text), a field's
 //    value or a block's content from the answer, or from its key data-key. data-get, data-with as for checks.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
@@ -99,9 +99,10 @@ var care = (function () {
             m = o.message || o.Message || o.msg || o.strMsg || o.parseErrorMsg || o.error || (typeof o.result === "string" ? o.result : "");
             if (o.success === false || o.result === false || o.isValid === false) return m || "Not done.";
             if (m || o.success === true || o.result === true) return m || "Done.";
-            // An answer of values only: its simple values, named.
-            return Object.keys(o).filter(function (k) { return o[k] === null || typeof o[k] !== "object"; })
-                .map(function (k) { return k + ": " + o[k]; }).join(", ") || "Done.";
+            // An answer of values only: its simple values, named (those of a set of named values, such as id: name, too).
+            var simple = function (v) { return v === null || typeof v !== "object"; };
+            return Object.keys(o).filter(function (k) { return simple(o[k]) || !Array.isArray(o[k]); })
+                .map(function (k) { return k + ": " + (simple(o[k]) ? o[k] : Object.keys(o[k]).map(function (j) { return o[k][j]; }).filter(simple).join(", ")); }).join(", ") || "Done.";
         }
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
     }
@@ -176,7 +177,7 @@ var care = (function () {
         var data = form ? new FormData(form) : new FormData(), r = new XMLHttpRequest();
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         Object.keys(map || {}).forEach(function (p) {
-            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : ((form && fieldValues(form, f)) || [""])[0];
+            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : ((form && fieldValues(form, f)) || [""]).join(",");
             data.delete(p); data.append(p, v);
         });
         if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
@@ -232,7 +233,7 @@ var care = (function () {
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
             if (el.tagName === "SELECT") {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
-                (Array.isArray(v) ? v : []).forEach(function (item) {
+                (Array.isArray(v) ? v : v && typeof v === "object" ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
                     var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
                     o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;
