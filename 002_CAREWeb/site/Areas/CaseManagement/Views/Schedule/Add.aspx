@@ -3,8 +3,10 @@
 <% Dim child = TryCast(ViewData("Child"), CAREData.Child) %>
 <h2>New schedule<%= If(child Is Nothing OrElse child.ID = 0, "", " for child " & child.ID & ": " & Html.Encode(child.FirstName & " " & child.LastName)) %></h2>
 <% If Model.ChildID = 0 AndAlso child IsNot Nothing Then Model.ChildID = child.ID %>
-<form method="post" action="<%= Url.Action("Create", "Schedule") %>">
+<form method="post" action="<%= Url.Action("Create", "Schedule") %>" data-checks='[{"url":"<%= Url.Action("ValidateInactiveProvider") %>","get":true,"with":{"IsCopy":"=0"},"flag":"invalidPvMsg"},{"url":"<%= Url.Action("MaximumEnrollmentCheck") %>","get":true,"flag":"MaxProvider","message":"The provider is at its maximum enrollment."},{"url":"<%= Url.Action("MaximumEnrollmentCheck") %>","get":true,"flag":"MaxClassroom","message":"The classroom is at its maximum enrollment."},{"url":"<%= Url.Action("AttendanceHistoryDateConflict") %>","get":true,"with":{"CheckOption":"=0"},"flag":"result","message":"The child has attendance with the provider outside the schedule&#39;s dates."}]'>
     <% Html.RenderPartial("_ScheduleFields", Model) %>
+    <% Html.RenderPartial("_ProviderData") %>
     <input type="submit" value="Save" />
 </form>
+<form data-call method="get" action="<%= Url.Action("GenerateNOAOption_NewSchedule", "Schedule") %>"><input type="submit" value="NOA option for a new schedule" /></form>
 </asp:Content>

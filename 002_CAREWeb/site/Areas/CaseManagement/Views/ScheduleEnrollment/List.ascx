@@ -11,3 +11,17 @@
 <a href="<%= Url.RouteUrl("ScheduleEnrollment_SaveChanges", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = view}) %>">Save changes</a>
 </p>
 <% Html.RenderAction("ScheduleDetailListContent", "ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .paymentTypeCode = ViewData("paymentTypeCode"), .ScheduleDetailView = view}) %>
+<% ' In place: the generation's criteria (fixed and variable rows), the rows' totals, the child's school hours, and the rate book's rates to pick from.
+   Dim A = Function(action As String) Url.Action(action, "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object), .id = CType(Nothing, Object)})
+   Dim Q = Function(action As String, rest As String) A(action) & If(A(action).Contains("?"), "&", "?") & rest %>
+<form data-call method="get" action="<%= A("AutoScheduleCriteria") %>"><input type="hidden" name="scheduleID" value="<%= ViewData("parentId") %>" />
+    <input type="submit" value="Generate rows (criteria)" />
+    <button type="submit" data-call formaction="<%= Q("AutoVarScheduleCriteria", "ID=0") %>">Generate variable rows (criteria)</button>
+    <button type="submit" data-call formmethod="post" formaction="<%= A("CalculateTotals") %>">Totals</button>
+    <button type="submit" data-call formaction="<%= A("GetChildSchoolHours") %>">Child's school hours</button>
+</form>
+<form data-call method="get" action="<%= A("QuickPickScheduleRateBook") %>"><input type="hidden" name="ScheduleID" value="<%= ViewData("parentId") %>" /><input type="hidden" name="PaymentTypeCode" value="<%= ViewData("paymentTypeCode") %>" />
+    <label>Rate type <input type="text" name="RateTypeID" /></label> <label>Program <input type="text" name="ProgramID" /></label>
+    <% For Each f In {"Payment", "Weekend", "Evening", "SpecialNeeds"} %><label><%= f %> <select name="<%= f %>"><option value="false">No</option><option value="true">Yes</option></select></label> <% Next %>
+    <input type="submit" value="Rates of the rate book" />
+</form>

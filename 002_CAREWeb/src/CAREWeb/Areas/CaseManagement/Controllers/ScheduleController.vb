@@ -720,10 +720,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Try
                 ScheduleDetailTempRepository.MoveFromTemp(id)
-                Return RedirectToAction("Enrollment", New With {.id = id})
+                Return RedirectToAction("Enrollment", New With {.id = id, .ScheduleDetailView = If(Request.Form("ScheduleDetailView"), "0")})
             Catch e As CAREData.ModelValidation.ModelValidationException
 
-                Return RedirectToAction("Enrollment", New With {.id = id})
+                Return RedirectToAction("Enrollment", New With {.id = id, .ScheduleDetailView = If(Request.Form("ScheduleDetailView"), "0")})
 
             End Try
         End Function
