@@ -8,7 +8,7 @@
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
 //    "ok": true where the answer says that all is well, "message": words for when the answer gives none}. They are
-//    called in turn with the form's fields (a field's several values joined by commas) after its rules pass; the first whose answer flags a problem (true, a
+//    called in turn with the form's fields (a list of ticked boxes' values joined by commas) after its rules pass; the first whose answer flags a problem (true, a
 //    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
 //    of its form that data-on names (space-separated) changes: a list's choices from the answer's items (or id: text), a field's
@@ -177,7 +177,8 @@ var care = (function () {
         var data = form ? new FormData(form) : new FormData(), r = new XMLHttpRequest();
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         Object.keys(map || {}).forEach(function (p) {
-            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : ((form && fieldValues(form, f)) || [""]).join(",");
+            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : (form && fieldValues(form, f)) || [""];
+            if (typeof v !== "string") v = form && [].filter.call(form.elements, function (e) { return named(e, f) && e.type === "checkbox"; }).length > 1 ? v.join(",") : v[0];
             data.delete(p); data.append(p, v);
         });
         if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
