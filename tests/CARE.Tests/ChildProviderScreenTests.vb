@@ -140,6 +140,49 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(teacher, Site.GetPage(teachers & "List"))
     End Sub
 
+    ''' <summary>J057: a second provider's Tax ID that the first has is flagged by the check its General form names before it saves.</summary>
+    <Fact>
+    Public Sub ProviderTaxIDOfAnotherProviderIsFlaggedBeforeTheSave()
+        Dim first = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()), second = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim taxID = "9" & TestData.UniqueText().Substring(0, 8)
+        Site.Post("/CaseManagement/Provider/General/" & first, "TaxID", taxID, "Denied", "False")
+        Dim page = Site.GetPage("/CaseManagement/Provider/General/" & second)
+        Assert.Contains("Provider ID " & first & " has the same provider Tax ID.", PageCalls.CallCheck(Site, page, "/Provider/General/", "CheckForDuplicateTaxID", "TaxID", taxID))
+        Assert.Contains("""isDuplicate"":false", PageCalls.CallCheck(Site, page, "/Provider/General/", "CheckForDuplicateTaxID", "TaxID", taxID & "1"))
+    End Sub
+
+    ''' <summary>The provider's tabs call their jobs' actions in place, each form as its tab gives it (J056-J065).</summary>
+    <Theory>
+    <InlineData("Contact", "CellPhoneContacts", "{""result"":false}")>
+    <InlineData("Children", "Children_Detail", "<th>Child</th>")>
+    <InlineData("Trustline", "ShowProviderTrustline", "/Provider/Search_Trustline")>
+    <InlineData("DirectDeposit", "ListSummaryContent", "<th style=""width:"">EFTNotification No</th>")>
+    <InlineData("NonOperationalDays", "CopyHolidaysPreview", "name=""Startdate""")>
+    <InlineData("PaymentAlert", "ProviderPaymentAlert/ListContentBySearchDates", "<th style=""width:"">Start Date</th>")>
+    Public Sub ProviderTabsCallTheirActionsInPlace(tab As String, part As String, expected As String)
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Assert.Contains(expected, PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/" & tab & "/" & providerID), part))
+    End Sub
+
+    ''' <summary>J053/J054: the classroom opens a teacher's schedule in place; its copy of a day is refused while the
+    ''' teacher has no day (ValidateCopy), and its weekly hours are those of its days.</summary>
+    <Fact>
+    Public Sub TeacherScheduleOpensFromTheClassroomWithItsCopyCheck()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Classroom/Create", "ProviderID", providerID.ToString(), "Name", "Room", "MaximumEnrollment", "10")
+        Dim classroomID As Integer
+        Using db As New CAREEntities
+            classroomID = db.Classrooms.Single(Function(c) c.ProviderID = providerID).ID
+        End Using
+        Site.Post("/CaseManagement/Classroom/" & classroomID & "/Teachers/Create", "ClassroomID", classroomID.ToString(), "LastName", "Tee", "FirstName", "Tina", "StartDate", "01/01/2027")
+        Dim schedule = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/" & providerID & "/Classroom/Show/" & classroomID), "TeacherSchedule")
+        Assert.Contains("""recordExist"":0", PageCalls.CallCheck(Site, schedule, "CopyDay", "ValidateCopy"))
+        Dim teacherID = Regex.Match(schedule, "name=""TeacherID"" value=""(\d+)""").Groups(1).Value
+        Site.Post("/CaseManagement/ProviderClassroomTeacherSchedule/Create?parentId=" & teacherID, "TeacherID", teacherID, "Day", "2", "StartTime", "01/01/1900 08:00", "StopTime", "01/01/1900 14:00", "Hours", "6")
+        Assert.Contains("""recordExist"":1", PageCalls.CallCheck(Site, schedule, "CopyDay", "ValidateCopy"))
+        Assert.Contains("""weeklyHours"":6", PageCalls.CallForm(Site, schedule, "updateHours"))
+    End Sub
+
     ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
@@ -160,6 +203,22 @@ Public Class ChildProviderScreenTests
             Assert.Equal(providerID, schedule.ProviderID)
             Assert.Equal(#1/1/2027#, schedule.StartDate.Value)
         End Using
+    End Sub
+
+    ''' <summary>J071: a new schedule with a provider at its maximum enrollment is flagged by the check its Add form names;
+    ''' the enrollment page saves its working copy (SaveAllDetail) and comes back to it.</summary>
+    <Fact>
+    Public Sub ScheduleAtAFullProviderIsFlaggedAndItsRowsSaved()
+        Dim familyID = ChildProviderData.NewFamily()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Site.Post("/CaseManagement/Provider/General/" & providerID, "MaximumEnrollment", "1", "Denied", "False")
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText()), providerID, Date.Today.AddDays(-1).ToString("MM/dd/yyyy"))
+        Dim second = ChildProviderData.NewChild(Site, familyID, "Kid" & TestData.UniqueText())
+        Dim add = Site.GetPage("/CaseManagement/Schedule/Add/" & second)
+        Assert.Contains("""MaxProvider"":1", PageCalls.CallCheck(Site, add, "/Schedule/Create", "MaximumEnrollmentCheck", "ProviderID", providerID.ToString()))
+        Dim enrollment = Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0")
+        Assert.Contains("""isValid"":1", PageCalls.CallCheck(Site, enrollment, "SaveAllDetail", "ValidateUniquePrograms"))
+        Assert.Contains("<h2>Schedule " & scheduleID & ":", PageCalls.CallForm(Site, enrollment, "SaveAllDetail"))
     End Sub
 
     ''' <summary>

@@ -460,6 +460,46 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
     End Sub
 
+    ''' <summary>J038: the reminder's Compliance Entry box sends one value (its page's script leaves out the box's hidden
+    ''' false while it is ticked), so a reminder is saved with the box ticked and with it clear.</summary>
+    <Fact>
+    Public Sub ReminderIsSavedWithItsComplianceEntryTickedAndClear()
+        Dim id = AddFamily("Rem" & TestData.UniqueText())
+        Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
+        Assert.Contains(".disabled = box.checked", add)
+        For Each entry In {"true", "false"}
+            Site.Post(FormAction(add, "/Reminders/Create"), "FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", "Entry", "ComplianceEntry", entry, "SelectTasks", "", "SubmitFromAdd", "True")
+        Next
+        Assert.Equal("true false", Sql("SELECT string_agg(""ComplianceEntry""::text, ' ' ORDER BY ""FamilyReminderID"") FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
+    End Sub
+
+    ''' <summary>J046: an inactive specialist that a family has is flagged by the check the specialist's Add form names;
+    ''' the Specialists tab lists the family's inactive specialists in place.</summary>
+    <Fact>
+    Public Sub InactiveSpecialistIsFlaggedAndListedByStatus()
+        Dim id = AddFamily("Spec" & TestData.UniqueText())
+        Dim spec = Sql("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""AgencyID"", ""Active"") VALUES ('Sam', 'Spec', 1, true) RETURNING ""SpecialistID""").ToString()
+        Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", spec, "PrimarySpecialist", "false")
+        Sql("UPDATE ""tlkpSpecialist"" SET ""Active"" = false WHERE ""SpecialistID"" = " & spec)
+        Dim tab = Site.GetPage("/CaseManagement/Family/Specialists/" & id)
+        Assert.Contains("""inactive"":true", PageCalls.CallCheck(Site, Site.GetPage(Link(tab, "FamilySpecialist/Add")), "/FamilySpecialist/Create", "CheckSpecialistStatus", "SpecialistID", spec))
+        Assert.Contains(">" & spec & "<", PageCalls.CallForm(Site, tab, "SpecialistList", "SpecialistStatus", "0"))
+    End Sub
+
+    ''' <summary>J045: a need's new schedule of an effective date that the need has is flagged by the check its Save names.</summary>
+    <Fact>
+    Public Sub NeedScheduleOfATakenEffectiveDateIsFlagged()
+        Dim id = AddFamily("Need" & TestData.UniqueText())
+        Dim status = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Working', 'W', false) RETURNING ""NeedStatusID""").ToString()
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", status, "Employment", "1", "FamilyMemberID", "1",
+                  "ServiceStartDate", "01/01/2025", "Name", "Work", "HasSchedule", "1", "EffectiveDate", "01/01/2025", "WeeklyHoursTotal", "8", "RowCount", "1", "Hours1", "8",
+                  "StartTime1", "09:00", "StopTime1", "17:00", "Monday1", "true")
+        Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+        Dim add = Site.GetPage(Link(Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id), "AddSchedule"))
+        Assert.Contains("""result"":1", PageCalls.CallCheck(Site, add, "CreateSchedule", "ValidateEffectiveDate", "EffectiveDate", "01/01/2025"))
+        Assert.Contains("""result"":0", PageCalls.CallCheck(Site, add, "CreateSchedule", "ValidateEffectiveDate", "EffectiveDate", "02/01/2025"))
+    End Sub
+
     ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of
     ''' family records (HF1 the family, HF2 its eligibilities) in the layout the import reads.</summary>
     <Fact>
