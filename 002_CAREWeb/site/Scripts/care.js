@@ -9,8 +9,9 @@
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
 //    "ok": true where the answer says that all is well, "message": words for when the answer gives none, "when": a
 //    field without which (empty or 0) the check is not asked, "says": the key of the answer that holds its message}. They are
-//    called in turn with the form's fields after its rules pass; the first whose answer flags a problem (true, a
-//    number above 0, a text, success/isValid/result false) shows its message, and the form does not post.
+//    called in turn with the form's fields (a list of ticked boxes' values joined by commas) after its rules pass; the
+//    first whose answer flags a problem (true, a number above 0, a text, success/isValid/result false) shows its
+//    message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
 //    of its form that data-on names (space-separated) changes: a list's (or datalist's) choices from the answer's items
 //    (or a dictionary's keys and values, or pairs of value and text; options it writes are put in as they are), or its
@@ -103,9 +104,11 @@ var care = (function () {
             m = o.message || o.Message || o.msg || o.strMsg || o.parseErrorMsg || o.error || (typeof o.result === "string" ? o.result : "");
             if (o.success === false || o.result === false || o.isValid === false) return m || "Not done.";
             if (m || o.success === true || o.result === true) return m || "Done.";
-            // An answer of values only: its simple values, named (an empty one, such as no error, says nothing).
-            return Object.keys(o).filter(function (k) { return o[k] === null || (typeof o[k] !== "object" && o[k] !== ""); })
-                .map(function (k) { return k + ": " + o[k]; }).join(", ") || "Done.";
+            // An answer of values only: its simple values, named (an empty one, such as no error, says nothing; those of a
+            // set of named values, such as id: name, too).
+            var simple = function (v) { return v === null || typeof v !== "object"; };
+            return Object.keys(o).filter(function (k) { return simple(o[k]) ? o[k] !== "" : !Array.isArray(o[k]); })
+                .map(function (k) { return k + ": " + (simple(o[k]) ? o[k] : Object.keys(o[k]).map(function (j) { return o[k][j]; }).filter(simple).join(", ")); }).join(", ") || "Done.";
         }
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
     }
@@ -180,7 +183,8 @@ var care = (function () {
         var data = form ? new FormData(form) : new FormData(), r = new XMLHttpRequest();
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         Object.keys(map || {}).forEach(function (p) {
-            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : ((form && fieldValues(form, f)) || [""])[0];
+            var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : (form && fieldValues(form, f)) || [""];
+            if (typeof v !== "string") v = form && [].filter.call(form.elements, function (e) { return named(e, f) && e.type === "checkbox"; }).length > 1 ? v.join(",") : v[0];
             data.delete(p); data.append(p, v);
         });
         if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
