@@ -72,6 +72,9 @@ Public Class PaymentScreenTests
         ' A full-time day at 75 is over the RMR of 45 (or, where another row's age bracket comes first, no RMR is found): the check refuses
         ' it with the controller's message.
         Dim rmr = Attribute(Attribute(line, "data-checks=""([^""]*)"""), """url"":""([^""]*ValidateRMR)""")
+        ' The check reads the multipliers in force, which the agency sets up: one that applies to no provider type.
+        PaymentCase.Scalar($"INSERT INTO ""tlkpRMRMultiplier"" (""RMRDescriptionID"", ""EffectiveDate"", ""Multiplier"", ""RMRMultiplierCode"", ""AppliesToExempt"", ""AppliesToNonExempt"")
+            SELECT ""RMRDescriptionID"", '2026-01-01', 1, 'T', false, false FROM ""tlkpRMRDescription"" WHERE ""RMRDescription"" = 'T{c.Tag}'")
         Dim ids = PaymentCase.Scalar($"SELECT concat_ws(',', t.""PaymentTypeID"", r.""RateTypeID"", c.""CareTimeID"") FROM ""tlkpPaymentType"" t, ""tlkpRateType"" r, ""tlkpCareTime"" c
             WHERE t.""PaymentType"" = 'T{c.Tag}' AND r.""RateType"" = 'Daily' AND c.""CareTime"" = 'Full time'").ToString().Split(","c)
         Dim answer = Site.Post(rmr, "ChildID", c.Child, "ProviderID", c.Provider, "StartDate", "10/1/2026", "StopDate", "10/31/2026", "ProgramID", c.Program, "ScheduleID", c.Schedule,
