@@ -58,8 +58,10 @@ Public Class ChildProviderScreenTests
         For Each note In {"01/10/2027|called about fees", "03/10/2027|visited the site"}
             Site.Post("/CaseManagement/ProviderLogNotes/Create?parentId=" & providerID, "ProviderID", providerID.ToString(), "LogDate", note.Split("|"c)(0), "LogNotes", note.Split("|"c)(1), "Viewed", "false")
         Next
-        Dim search = Function(query As String) Site.GetPage("/CaseManagement/ProviderLogNotes/ListBySearchQuery?parentId=" & providerID & "&query=" & Uri.EscapeDataString(query))
-        For Each found In {search("fees,,"), search(",01/01/2027,01/31/2027")}
+        ' The log notes tab's search form: notes, log date from and to, each a "query" field.
+        Dim form = Regex.Match(Site.GetPage("/CaseManagement/Provider/LogNotes/" & providerID), "<form method=""get"" action=""([^""]*ListBySearchQuery[^""]*)"">").Groups(1).Value
+        Dim search = Function(terms As String()) Site.GetPage(Net.WebUtility.HtmlDecode(form) & "?" & String.Join("&", terms.Select(Function(t) "query=" & Uri.EscapeDataString(t))))
+        For Each found In {search({"fees", "", ""}), search({"", "01/01/2027", "01/31/2027"})}
             Assert.Contains("called about fees", found)
             Assert.DoesNotContain("visited the site", found)
         Next

@@ -3,7 +3,8 @@
     <%-- The list of a screen, rendered in place by its content action: ListContent for List, and likewise
          SchoolListContent for SchoolList, ListContentByEffectiveDate for ListByEffectiveDate, and for an action
          without List in its name its Listing (RateBookDetailRateListing for RateBookDetailRate); that action's
-         parameters are taken from the ViewData values of their names. --%>
+         parameters are taken from the ViewData values of their names (a search form's terms, joined by commas where the
+         content action takes them as one text). --%>
     <%
         Dim action = CStr(ViewContext.RouteData.Values("action"))
         Dim content = If(action.Contains("List"), action.Replace("List", "ListContent"), action & "Listing")
@@ -11,7 +12,7 @@
         If method Is Nothing Then content = "ListContent" : method = ViewContext.Controller.GetType().GetMethod("ListContent")
         Dim values As New RouteValueDictionary
         For Each p In method.GetParameters()
-            If ViewData(p.Name) IsNot Nothing Then values(p.Name) = ViewData(p.Name)
+            If ViewData(p.Name) IsNot Nothing Then values(p.Name) = If(p.ParameterType Is GetType(String) AndAlso TypeOf ViewData(p.Name) Is String(), String.Join(",", CType(ViewData(p.Name), String())), ViewData(p.Name))
         Next
     %>
     <h2><%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>

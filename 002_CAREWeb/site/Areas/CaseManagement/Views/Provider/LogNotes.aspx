@@ -2,7 +2,7 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
 <p><a href="<%= Url.Action("Add", "ProviderLogNotes", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderLogNotes", New With {.parentId = Model.ID}) %>
-<form method="get" action="<%= Url.Action("ListBySearchQuery", "ProviderLogNotes", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>"><label for="query">Search (date,notes)</label> <input type="text" id="query" name="query" /> <input type="submit" value="Search" /></form>
+<form method="get" action="<%= Url.Action("ListBySearchQuery", "ProviderLogNotes", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>"><label>Notes <input type="text" name="query" /></label> <label>Log date from <input type="text" name="query" /></label> <label>to <input type="text" name="query" /></label> <input type="submit" value="Search" /></form>
 <% If Model.tlnkProviderLogs.Count > 0 Then %>
 <form data-call method="get" action="<%= Url.Action("CopyCriteria", "ProviderLogNotes", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">
     <select name="Id"><% For Each n In Model.tlnkProviderLogs %><option value="<%= n.ID %>"><%= n.LogDate %> <%= Html.Encode(n.LogNotes) %></option><% Next %></select>
