@@ -328,7 +328,8 @@ Public Class ChildProviderScreenTests
 
         Try
             Dim route = "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/"
-            Assert.Contains("Schedule rows (01)", Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"))
+            Dim rows = Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0")
+            Assert.Contains("Schedule rows (01)", rows)
             ' The child has no program: the row's form still opens (the schedule's program is then 0).
             Dim rowForm = Site.GetPage(route & "0/Add/01")
             Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", rowForm)
@@ -343,7 +344,12 @@ Public Class ChildProviderScreenTests
             Assert.Equal("The schedule detail was successfully deleted.", Site.Post(route & "0/Delete/01/" & extra))
             Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tmpScheduleDetail"" WHERE ""ScheduleDetailID"" = @p0", extra)))
             ' The working copy's totals carry its rows' RMR exceptions (the market rate each row is above).
-            Assert.Contains("""MarketRate"":250", Site.Post(route & "0/CalculateTotals/01", "scheduleID", scheduleID.ToString()))
+            Assert.Contains("""MarketRate"":250", PageCalls.CallButton(Site, rows, "AutoScheduleCriteria", "CalculateTotals"))
+            ' The page's other generation aids open in place: criteria, variable rows' criteria, school hours, the rate book's rates.
+            Assert.Contains("ScheduleEnrollment/GenerateAutoSchedule", PageCalls.CallForm(Site, rows, "AutoScheduleCriteria"))
+            Assert.Contains("ScheduleEnrollment/GenerateVarSchedule", PageCalls.CallButton(Site, rows, "AutoScheduleCriteria", "AutoVarScheduleCriteria"))
+            Assert.Contains("""schoolHoursID"":0", PageCalls.CallButton(Site, rows, "AutoScheduleCriteria", "GetChildSchoolHours"))
+            Assert.Contains("<th>Rate book row</th>", PageCalls.CallForm(Site, rows, "QuickPickScheduleRateBook", "RateTypeID", rateTypeID.ToString()))
             Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
             Using db As New CAREEntities
                 Dim row = db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID)
@@ -664,7 +670,7 @@ Public Class ChildProviderScreenTests
         fields(5) = "April license"
         files.PostFile(path & "Update/" & id & parent, "Filepath", Nothing, fields)
         Assert.Equal(text, Site.GetPage(path & "ShowDocument?providerDocumentID=" & id))
-        Assert.Contains("<td>April license</td>", Site.GetPage(path & "ListBySearchQuery" & parent & "&query=,licenses,april"))
+        Assert.Contains("<td>April license</td>", PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/LaserficheDocuments/" & providerID), "ProviderLaserficheDocument/ListBySearchQuery", "query", ",licenses,april"))
         Site.Post(path & "Delete/" & id & parent)
         Assert.DoesNotContain("April license", Site.GetPage("/CaseManagement/Provider/Documents/" & providerID))
     End Sub
@@ -675,10 +681,12 @@ Public Class ChildProviderScreenTests
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Dim path = "/CaseManagement/ProviderPaymentRMRAlert/", who = "childID=" & childID & "&providerID=" & providerID, text = "Above RMR " & TestData.UniqueText()
-        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", Site.GetPage(path & "AddAlert?" & who))
+        Dim tab = Site.GetPage("/CaseManagement/Provider/PaymentAlert/" & providerID), child = {"childID", childID.ToString(), "startDate", "01/15/2027", "stopDate", "02/28/2027"}
+        Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", PageCalls.CallForm(Site, tab, "AddAlert", child))
         Site.Post(path & "Create", "ProviderID", providerID.ToString(), "ChildID", childID.ToString(), "StartDate", "01/01/2027", "StopDate", "01/31/2027", "Description", text)
         Assert.Contains(text, Site.GetPage(path & "ListAlert?" & who))
-        Assert.Contains(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=01/15/2027&stopDate=02/28/2027"))
+        Assert.Contains(text, PageCalls.CallButton(Site, tab, "AddAlert", "ListContentAlert", child))
+        Assert.Contains(text, PageCalls.CallButton(Site, tab, "AddAlert", "ProviderPaymentRMRAlert/ListContentBySearchDates", child))
         Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))
     End Sub
 
@@ -720,7 +728,7 @@ Public Class ChildProviderScreenTests
     <Fact>
     Public Sub RequestForDocumentationIsMadeWithItsTemplateAndDocument()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
-        Dim template As New ProviderNOATemplate With {.TemplateType = "Letter", .NOAText = "Dear provider", .Letter = True}
+        Dim template As New ProviderNOATemplate With {.TemplateType = "Letter", .NOAText = "Dear provider", .Letter = True, .RequestForDocumentation = True}
         Dim document As New ProviderRequiredDocument With {.Name = "License " & TestData.UniqueText()}
         Using db As New CAREEntities
             db.ProviderNOATemplates.AddObject(template)
@@ -732,9 +740,12 @@ Public Class ChildProviderScreenTests
         Site.Post(path & "Update/" & id, "CreationDate", "01/02/2027", "EffectiveDate", "01/02/2027", "Notes", notes, "PrintAddress", "2", "Spanish", "false",
                   "TemplateTypeID", "2", "TemplateID", template.ID.ToString())
         Assert.Contains("<td>" & notes & "</td><td>2</td><td></td><td></td><td>" & template.ID & "</td>", Site.GetPage("/CaseManagement/Provider/RequestForDocumentation/" & providerID))
-        Assert.Contains("""letter"":1", Site.GetPage(path & "FindTemplate?TemplateID=" & template.ID))
+        ' The request's page fills the letter templates (type 2), tells its template a letter, and lists its required documents.
+        Dim edit = Site.GetPage(path & "Edit/" & id)
+        Assert.Contains("""" & template.ID & """:""Letter|Dear provider""", PageCalls.CallFill(Site, edit, "RequeryRequestForDocTemplate", "TemplateTypeID", "2"))
+        Assert.Contains("""letter"":1", PageCalls.CallFill(Site, edit, "FindTemplate", "TemplateID", template.ID.ToString()))
         Site.Post(path & "UpdateDocuments/" & id, "assigned_documents", document.ID.ToString())
-        Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", Site.GetPage(path & "RequiredDocuments/" & id))
+        Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", PageCalls.CallButton(Site, edit, "Update", "RequiredDocuments"))
     End Sub
 
     ''' <summary>
@@ -857,11 +868,11 @@ Public Class ChildProviderScreenTests
         Dim shown = Site.Post(screen & "Create", fields)
         Assert.Contains(note, shown)
         Dim id = Regex.Match(shown, "NOACertificate/Edit/(\d+)").Groups(1).Value
-        Assert.Contains("""effectiveDate"":""1/1/2027""", Site.GetPage(screen & "GetEffectiveDate?scheduleId=" & scheduleID))
+        Assert.Contains("""effectiveDate"":""1/1/2027""", PageCalls.CallForm(Site, Site.GetPage(tab), "GetEffectiveDate"))
         Dim text = "Ends care " & TestData.UniqueText(), document = "Form " & TestData.UniqueText()
         AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderNOATemplate"" (""NOA"", ""NOATermination"", ""Certificate"", ""RequestForDocumentation"", ""TemplateType"", ""Spanish"", ""NOAText"", ""Letter"")
                                   VALUES (false, true, false, false, 'Term', false, @p0, false)", text)
-        Assert.Contains("Term | " & text, Site.GetPage(screen & "GetNOATemplateListing?NOATypeID=1&Spanish=false"))
+        Assert.Contains("Term | " & text, PageCalls.CallFill(Site, Site.GetPage(screen & "Edit/" & id), "GetNOATemplateListing", "CertificateReportTypeID", "1"))
         Dim documentID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderRequiredDocument"" (""ProviderRequiredDocument"") VALUES (@p0) RETURNING ""ProviderRequiredDocumentID""", document).ToString()
         Dim selector = Regex.Match(Site.GetPage(screen & "Edit/" & id), "href=""([^""]+RequiredDocumentSelector[^""]+)""").Groups(1).Value
         Assert.Contains(document, Site.GetPage(selector))
@@ -871,6 +882,17 @@ Public Class ChildProviderScreenTests
         Assert.Contains(note & " changed", Site.Post(screen & "Update/" & id, fields))
         Assert.Equal("The certificate was successfully deleted.", Site.Post(screen & "Delete/" & id))
         Assert.DoesNotContain(note, Site.GetPage(tab))
+    End Sub
+
+    ''' <summary>J075: the other rates tab lists the agency's other rate descriptions in place (DescriptionList).</summary>
+    <Fact>
+    Public Sub OtherRatesTabListsTheDescriptionsInPlace()
+        Dim description As New OtherRateDescription With {.Name = "Rate " & TestData.UniqueText()}
+        Using db As New CAREEntities
+            db.OtherRateDescriptions.AddObject(description)
+            db.SaveChanges()
+        End Using
+        Assert.Contains(description.ID & ": " & description.Name, PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Schedule/OtherRates/" & NewScheduleOfANewChild()), "DescriptionList"))
     End Sub
 
     ''' <summary>A user whose group may not add family compliance records or notices is given the blank New form by

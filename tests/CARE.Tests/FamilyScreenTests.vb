@@ -439,7 +439,7 @@ Public Class FamilyScreenTests
         Dim queueID = CInt(Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id))
         ' The queued plan's page offers its Post.
         Assert.Contains("action=""/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID & """", queued)
-        Assert.Contains("""hasFutureActivity"":0", Site.GetPage("/CaseManagement/FamilyPaymentPlanQueue/ValidateFutureActivity?QueueID=" & queueID))
+        Assert.Contains("""hasFutureActivity"":0", PageCalls.CallCheck(Site, queued, "/Post?QueueID=", "ValidateFutureActivity"))
         Assert.Equal("True", Site.Post("/CaseManagement/FamilyPaymentPlanQueue/Post?QueueID=" & queueID))
 
         Assert.Equal(0D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""InvoiceID"" = " & invoice)))
@@ -448,6 +448,8 @@ Public Class FamilyScreenTests
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
         Dim plan = Sql("SELECT ""PaymentPlanID"" FROM ""tblFamilyPaymentPlan"" WHERE ""FamilyID"" = " & id).ToString()
+        ' J036: the tab fills the invoices of the plan typed into its Plan field (RequeryPaymentPlanDetail).
+        Assert.Contains(invoice.ToString(), PageCalls.CallFill(Site, tab, "RequeryPaymentPlanDetail", "PaymentPlanID", plan))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyPaymentPlan/Delete/" & plan & "?parentId=" & id))
         Assert.Equal(100D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND NOT ""Void""")))
     End Sub
@@ -946,13 +948,13 @@ Public Class FamilyScreenTests
         Assert.Equal("4.0000 6", Sql("SELECT ""Hours"" || ' ' || string_agg(""DayID""::text, ',') " & saved & " GROUP BY ""Hours"""))
         Assert.Contains("name=""Sat""", Site.GetPage(lines & "WeekDaysPopup?WeeklySchedule=4"))
 
-        Dim tempLine = Regex.Match(Site.GetPage(screen & "Show?Header=h&familySchoolID=" & school & "&" & schedule), "FamilySchoolScheduleDetailID=\d+").Value
+        Dim show = Site.GetPage(screen & "Show?Header=h&familySchoolID=" & school & "&" & schedule), tempLine = Regex.Match(show, "FamilySchoolScheduleDetailID=\d+").Value
         Site.Post(lines & "Update?" & schedule & "&" & tempLine, "StartTime", "09:00", "StopTime", "11:00", "Hours", "2", "Friday", "true")
-        Site.GetPage(lines & "RefreshTempSched/" & schedule.Split("="c)(1))
+        PageCalls.CallForm(Site, show, "RefreshTempSched")
         Assert.Contains("<td>08:00</td><td>12:00</td>", Site.GetPage(lines & "ListContent?familySchoolID=" & school & "&" & schedule))
 
         Site.Post(screen & "Update?Header=h&familySchoolID=" & school & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "0", "Memo", "autumn")
-        Assert.Contains("""FamilyschoolID"":" & school, Site.GetPage(screen & "ValidateSchoolSchedule?" & schedule))
+        Assert.Contains("""FamilyschoolID"":" & school, PageCalls.CallForm(Site, show, "ValidateSchoolSchedule"))
         Assert.DoesNotContain("<td>autumn</td>", Site.GetPage(page))
     End Sub
 

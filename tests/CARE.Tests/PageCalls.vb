@@ -40,15 +40,40 @@ Friend Module PageCalls
         Dim form = FindForm(page, formPart)
         Dim checks = Newtonsoft.Json.Linq.JArray.Parse(WebUtility.HtmlDecode(Regex.Match(form.Value, "data-checks='([^']*)'").Groups(1).Value))
         Dim check As Newtonsoft.Json.Linq.JToken = Enumerable.First(checks, Function(c As Newtonsoft.Json.Linq.JToken) c("url").ToString().Contains(checkPart))
-        Dim list = Fields(form, changes)
-        If check("with") IsNot Nothing Then
-            For Each p As Newtonsoft.Json.Linq.JProperty In check("with").Children()
-                Dim f = p.Value.ToString(), at = list.IndexOf(f), value = If(f.StartsWith("="), f.Substring(1), If(at >= 0 AndAlso at Mod 2 = 0, list(at + 1), ""))
-                Dim own = list.FindIndex(Function(x) String.Equals(x, p.Name, StringComparison.OrdinalIgnoreCase))
-                If own >= 0 AndAlso own Mod 2 = 0 Then list.RemoveRange(own, 2)
-                list.Add(p.Name) : list.Add(value)
-            Next
-        End If
-        Return site.GetPage(Query(check("url").ToString(), list))
+        Return site.GetPage(Query(check("url").ToString(), Mapped(Fields(form, changes), check("with"))))
+    End Function
+
+    ''' <summary>The fields with a check's or fill's "with" map applied (a parameter given a field's value or "=value").</summary>
+    Private Function Mapped(list As List(Of String), map As Newtonsoft.Json.Linq.JToken) As List(Of String)
+        If map Is Nothing Then Return list
+        For Each p As Newtonsoft.Json.Linq.JProperty In map.Children()
+            Dim f = p.Value.ToString(), at = list.IndexOf(f), value = If(f.StartsWith("="), f.Substring(1), If(at >= 0 AndAlso at Mod 2 = 0, list(at + 1), ""))
+            Dim own = list.FindIndex(Function(x) String.Equals(x, p.Name, StringComparison.OrdinalIgnoreCase))
+            If own >= 0 AndAlso own Mod 2 = 0 Then list.RemoveRange(own, 2)
+            list.Add(p.Name) : list.Add(value)
+        Next
+        Return list
+    End Function
+
+    ''' <summary>The answer to a submit button (its formaction holding buttonPart) of the form whose action holds formPart.</summary>
+    Function CallButton(site As SiteFixture, page As String, formPart As String, buttonPart As String, ParamArray changes As String()) As String
+        Dim form = FindForm(page, formPart)
+        Dim button = Regex.Match(form.Value, "<button [^>]*formaction=""(?<action>[^""]*" & Regex.Escape(WebUtility.HtmlEncode(buttonPart)) & "[^""]*)""[^>]*>")
+        Assert.True(button.Success, "no button for " & buttonPart)
+        Dim action = WebUtility.HtmlDecode(button.Groups("action").Value)
+        If Regex.IsMatch(Regex.Match(button.Value, "formmethod=""\w+""").Value & form.Value, "^(formmethod=""get""|<form [^>]*method=""get"")") Then Return site.GetPage(Query(action, Fields(form, changes)))
+        Return site.Post(action, Fields(form, changes).ToArray())
+    End Function
+
+    ''' <summary>The answer that fills the page's element whose data-fill holds part, asked with its form's fields (and data-with) as care.js asks.</summary>
+    Function CallFill(site As SiteFixture, page As String, part As String, ParamArray changes As String()) As String
+        Dim el = Regex.Match(page, "<(select|input) [^>]*data-fill=""(?<url>[^""]*" & Regex.Escape(WebUtility.HtmlEncode(part)) & "[^""]*)""[^>]*>")
+        Assert.True(el.Success, "no data-fill for " & part)
+        Dim form = Regex.Matches(page, "<form [^>]*>.*?</form>", RegexOptions.Singleline).Cast(Of Match)().First(Function(f) f.Index < el.Index AndAlso el.Index < f.Index + f.Length)
+        Dim map = Regex.Match(el.Value, "data-with='([^']*)'").Groups(1).Value
+        Dim list = Mapped(Fields(form, changes), If(map = "", Nothing, Newtonsoft.Json.Linq.JObject.Parse(WebUtility.HtmlDecode(map))))
+        Dim url = WebUtility.HtmlDecode(el.Groups("url").Value)
+        If el.Value.Contains(" data-get") Then Return site.GetPage(Query(url, list))
+        Return site.Post(url, list.ToArray())
     End Function
 End Module
