@@ -166,7 +166,7 @@ Public Class SetupScreenTests
         Assert.Contains("<td>" & name & "E</td>", Site.GetPage("/Setup/SchoolDistrict/Search?id=&Name=" & Uri.EscapeDataString(name)))
 
         ' J321: the school's form shows the district's name as its ID is typed.
-        Assert.Contains("""name"":""" & name & "E""", Fill(Site.GetPage("/Setup/School/Add"), "SchoolDistrictID", id))
+        Assert.Contains("""name"":""" & name & "E""", Site.Fill(Site.GetPage("/Setup/School/Add"), "SchoolDistrictID", id))
         ' J322: the district goes with its own vacation.
         AttendanceFeeData.Execute("INSERT INTO ""tlkpSchoolDistrictVacation"" (""SchoolDistrictID"", ""Description"") VALUES (@p0, 'Break')", CInt(id))
         Site.Post("/Setup/SchoolDistrict/DeleteSchoolDistrict", "DistrictID", id)
@@ -283,9 +283,9 @@ Public Class SetupScreenTests
         Dim id = Regex.Match(Site.Post("/Setup/Specialist/Create?parentId=0", "FirstName", "Ann", "LastName", name, "AgencyID", "1", "Active", "false"), "/Setup/Specialist/Edit/(\d+)\?").Groups(1).Value
         Dim index = Site.GetPage("/Setup/Specialist")
         Assert.Contains(name, SendForm(index, "Specialist/SpecialistListContent", True, "Display", "1"))
-        Assert.Contains("""WorkerNumber"":", Fill(index, "ID", id))
+        Assert.Contains("""WorkerNumber"":", Site.Fill(index, "ID", id))
         Assert.Contains("/Setup/SpecialistWorkerNumber?parentId=" & id, SendForm(index, "Specialist/WorkNumbers", False, "ID", id))
-        Assert.Contains("""name"":", Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
+        Assert.Contains("""name"":", Site.Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
     End Sub
 
     ''' <summary>J315: the market rate page opens its new description form in place, and a description's list of a date
@@ -334,7 +334,7 @@ Public Class SetupScreenTests
         Site.Post(FormAction(add), Filled(add, tag, "Break " & tag))
         Assert.Contains("Break " & tag, SendForm(index, "SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID", True, "TemplateID", template))
         ' J325, J326: a track's form shows its template's name as typed; the templates' page finds them in place.
-        Assert.Contains("""name"":""Track " & tag, Fill(Site.GetPage("/Setup/SchoolTrack/Add"), "SchoolTrackTemplateID", template))
+        Assert.Contains("""name"":""Track " & tag, Site.Fill(Site.GetPage("/Setup/SchoolTrack/Add"), "SchoolTrackTemplateID", template))
         Dim search = SendForm(Site.GetPage("/Setup/SchoolTrackTemplate"), "SchoolTrackTemplate/SearchCriteria", True)
         Assert.Contains("""name"":""Track " & tag, SendForm(search, "SchoolTrackTemplate/Search", True, "Name", "Track " & tag))
         ' J326: the template goes with its vacations.
@@ -428,18 +428,6 @@ Public Class SetupScreenTests
         Next
         Dim path = "/Setup/" & action
         Return If(form.Groups(1).Value = "get", Site.GetPage(path & "?" & SiteFixture.Form(fields.ToArray())), Site.Post(path, fields.ToArray()))
-    End Function
-
-    ''' <summary>What a page's data helper (care.js data-fill) answers when its fields are typed: the element whose data-on
-    ''' names the first field calls its address with the values, each under the name its data-with gives.</summary>
-    Private Function Fill(page As String, ParamArray typed As String()) As String
-        Dim helper = Regex.Matches(page, "data-fill=""([^""]+)""[^>]*? data-on=""([^""]*)""(?: data-with='([^']*)')?").Cast(Of Match)().First(Function(m) m.Groups(2).Value.Split(" "c).Contains(typed(0)))
-        Dim query As New List(Of String)
-        For i = 0 To typed.Length - 2 Step 2
-            Dim named = Regex.Match(helper.Groups(3).Value, """(\w+)"":""" & typed(i) & """").Groups(1).Value
-            query.AddRange({If(named = "", typed(i), named), typed(i + 1)})
-        Next
-        Return Site.GetPage(WebUtility.HtmlDecode(helper.Groups(1).Value) & "?" & SiteFixture.Form(query.ToArray()))
     End Function
 
     Private Shared Function FormAction(page As String) As String

@@ -52,6 +52,18 @@ Public Class SiteFixture
         Return Fetch(Cookies, path, Form(fields))
     End Function
 
+    ''' <summary>What a page's data helper (care.js data-fill) answers when its fields are typed: the element whose data-on
+    ''' names the first field calls its address with the values, each under the name its data-with gives.</summary>
+    Public Function Fill(page As String, ParamArray typed As String()) As String
+        Dim helper = Regex.Matches(page, "data-fill=""([^""]+)""[^>]*? data-on=""([^""]*)""(?: data-with='([^']*)')?").Cast(Of Match)().First(Function(m) m.Groups(2).Value.Split(" "c).Contains(typed(0)))
+        Dim query As New List(Of String)
+        For i = 0 To typed.Length - 2 Step 2
+            Dim named = Regex.Match(helper.Groups(3).Value, """(\w+)"":""" & typed(i) & """").Groups(1).Value
+            query.AddRange({If(named = "", typed(i), named), typed(i + 1)})
+        Next
+        Return GetPage(WebUtility.HtmlDecode(helper.Groups(1).Value) & "?" & Form(query.ToArray()))
+    End Function
+
     ''' <summary>A form body from name/value pairs.</summary>
     Public Shared Function Form(ParamArray fields As String()) As String
         Dim parts As New List(Of String)

@@ -174,7 +174,7 @@ Public Class UtilitiesScreenTests
         Site.Post("/Utilities/User/DeleteLock", "Items", "lock" & logon, "SelectedUserID", userID.ToString())
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tsysLock"" WHERE ""UserID"" = @p0", userID))
         ' The new user's form shows the typed password's strength.
-        Assert.Matches("^\{""pswdStrength"":[1-9]", Fill(Site.GetPage("/Utilities/User/Add"), "Password", "Passw0rd!x"))
+        Assert.Matches("^\{""pswdStrength"":[1-9]", Site.Fill(Site.GetPage("/Utilities/User/Add"), "Password", "Passw0rd!x"))
     End Sub
 
     <Fact>
@@ -239,7 +239,7 @@ Public Class UtilitiesScreenTests
         Assert.Contains("<option value=""" & familyID & "-02"">", Site.GetPage("/Utilities/SMSUtility/Criteria?ObjectTypeID=0&ObjectID=" & familyID))
         ' The page shows a language's texts, and sets and clears the families' worklist in place.
         Dim page = Site.GetPage("/Utilities/SMSUtility")
-        Assert.Contains("""docs"":{", Fill(page, "LanguageID", "1", "ObjectTypeID", "0"))
+        Assert.Contains("""docs"":{", Site.Fill(page, "LanguageID", "1", "ObjectTypeID", "0"))
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/SetFamilyList"">", page)
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/ClearFamilyList"">", page)
         Assert.Equal("True", Site.Post("/Utilities/SMSUtility/ClearFamilyList"))
@@ -324,7 +324,7 @@ Public Class UtilitiesScreenTests
         Dim fromID = program(), toID = program()
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
         ' The pair's form shows the two programs' names as their IDs are typed.
-        Assert.Contains("""newProgramName"":""Program ", Fill(Site.GetPage("/Utilities/ProgramTransfer/Add"), "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString()))
+        Assert.Contains("""newProgramName"":""Program ", Site.Fill(Site.GetPage("/Utilities/ProgramTransfer/Add"), "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString()))
         Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
         Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
@@ -473,18 +473,6 @@ Public Class UtilitiesScreenTests
             "VALUES (@p0, false, false, false, false, @p1, false, false, false, false, false, false, true, 'Test', @p2, @p3, true)",
             familyID, divisionID, "Family" & familyID, If(cellPhone, CObj(DBNull.Value)))
         Return familyID
-    End Function
-
-    ''' <summary>What a page's data helper (care.js data-fill) answers when its fields are typed: the element whose data-on
-    ''' names the first field calls its address with the values, each under the name its data-with gives.</summary>
-    Private Function Fill(page As String, ParamArray typed As String()) As String
-        Dim helper = Regex.Matches(page, "data-fill=""([^""]+)""[^>]*? data-on=""([^""]*)""(?: data-with='([^']*)')?").Cast(Of Match)().First(Function(m) m.Groups(2).Value.Split(" "c).Contains(typed(0)))
-        Dim query As New List(Of String)
-        For i = 0 To typed.Length - 2 Step 2
-            Dim named = Regex.Match(helper.Groups(3).Value, """(\w+)"":""" & typed(i) & """").Groups(1).Value
-            query.AddRange({If(named = "", typed(i), named), typed(i + 1)})
-        Next
-        Return Site.GetPage(WebUtility.HtmlDecode(helper.Groups(1).Value) & "?" & SiteFixture.Form(query.ToArray()))
     End Function
 
     Private Function NewSpecialist() As Integer
