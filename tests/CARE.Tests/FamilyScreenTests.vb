@@ -448,8 +448,9 @@ Public Class FamilyScreenTests
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
         Dim plan = Sql("SELECT ""PaymentPlanID"" FROM ""tblFamilyPaymentPlan"" WHERE ""FamilyID"" = " & id).ToString()
-        ' J036: the tab fills the invoices of the plan typed into its Plan field (RequeryPaymentPlanDetail).
-        Assert.Contains(invoice.ToString(), PageCalls.CallFill(Site, tab, "RequeryPaymentPlanDetail", "PaymentPlanID", plan))
+        ' J036: the tab fills the invoices of the plan typed into its Plan field (RequeryPaymentPlanDetail): its payments' invoices.
+        Dim payment = Sql("SELECT min(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND ""InvoiceID"" <> " & invoice).ToString()
+        Assert.Contains("""InvoiceID"":" & payment & ",", PageCalls.CallFill(Site, tab, "RequeryPaymentPlanDetail", "PaymentPlanID", plan))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyPaymentPlan/Delete/" & plan & "?parentId=" & id))
         Assert.Equal(100D, CDec(Sql("SELECT sum(""Total"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND NOT ""Void""")))
     End Sub
