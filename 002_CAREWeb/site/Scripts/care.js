@@ -237,16 +237,15 @@ var care = (function () {
         var form = el.form || el.closest("form");
         ask(el.getAttribute("data-fill"), el.hasAttribute("data-get"), form, null, JSON.parse(el.getAttribute("data-with") || "{}"), function (a, status) {
             var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
-            // A map of choices (ID to name, or name to ID) gives a list its items, the numbers (the IDs) as the values.
-            if (el.tagName === "SELECT" && v && typeof v === "object" && !Array.isArray(v)) v = Object.keys(v).map(function (k) {
-                return isNumber(k) || !isNumber(String(v[k])) ? { Value: k, Text: v[k] } : { Value: v[k], Text: k };
-            });
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
             if (el.tagName === "SELECT" && v !== null && v !== undefined && typeof v !== "object" && !/^\s*</.test(String(v))) { if ([].some.call(el.options, function (o) { return o.value === String(v); })) el.value = v; }
             else if (/^(SELECT|DATALIST)$/.test(el.tagName) && !(typeof v === "string" && /^\s*</.test(v))) {
                 [].slice.call(el.options).forEach(function (o, n) { if (n > 0 || o.value !== "") el.removeChild(o); });
-                (Array.isArray(v) ? v : v && typeof v === "object" ? Object.keys(v).map(function (k) { return { Value: k, Text: v[k] }; }) : []).forEach(function (item) {
+                // A map of choices gives its keys and values; a list's map of names to IDs (not a datalist's), the IDs as the values.
+                (Array.isArray(v) ? v : v && typeof v === "object" ? Object.keys(v).map(function (k) {
+                    return el.tagName === "SELECT" && !isNumber(k) && isNumber(String(v[k])) ? { Value: v[k], Text: k } : { Value: k, Text: v[k] };
+                }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
                     var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
                     o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;

@@ -1,10 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- The controller's client-side rules (ViewData "ClientSideValidations"): each rule's kind, field, comparison field
-     and message, for ~/Scripts/care.js, which checks them before a form posts and calls the forms marked data-call. --%>
-<% Dim rules = New List(Of Object)
-   For Each r As CAREData.ModelValidation.ValidationBase In If(TryCast(ViewData("ClientSideValidations"), IEnumerable), New Object() {})
-       Dim range = TryCast(r, CAREData.ModelValidation.ValidationRangeBase)
-       rules.Add(New With {.Kind = r.GetType().Name, r.Field, .ComparisonField = If(range Is Nothing, Nothing, range.ComparisonField), r.Message})
-   Next %>
-<script type="text/javascript">var careRules = <%= Newtonsoft.Json.JsonConvert.SerializeObject(rules, New Newtonsoft.Json.JsonSerializerSettings With {.StringEscapeHandling = Newtonsoft.Json.StringEscapeHandling.EscapeHtml}) %>;</script>
+<%-- The controller's client-side rules (_RulesJson), for ~/Scripts/care.js, which checks them before a form posts and
+     calls the forms marked data-call. --%>
+<script type="text/javascript">var careRules = <% Html.RenderPartial("_RulesJson") %>;</script>
 <script type="text/javascript" src="<%= Url.Content("~/Scripts/care.js") %>"></script>
