@@ -126,6 +126,14 @@ var care = (function () {
         return vals.length ? vals : [""];
     }
 
+    // A form's fields as its actions read them: a list of ticked boxes of a name (more than one box) as one value, joined by commas.
+    function formData(form) {
+        var data = new FormData(form), boxes = {};
+        [].forEach.call(form.elements, function (e) { if (e.type === "checkbox" && e.name) boxes[e.name] = (boxes[e.name] || 0) + 1; });
+        Object.keys(boxes).forEach(function (n) { if (boxes[n] > 1 && data.has(n)) data.set(n, data.getAll(n).join(",")); });
+        return data;
+    }
+
     if (typeof document === "undefined") return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
 
     function show(form, messages, cls, html) {
@@ -141,7 +149,7 @@ var care = (function () {
     // of the page (its tables) are read again; where the page's content has changed shape, all of it.
     function call(form, submitter) {
         var at = function (a) { return submitter && submitter.hasAttribute("form" + a) ? submitter.getAttribute("form" + a) : form.getAttribute(a); };
-        var data = new FormData(form), r = new XMLHttpRequest(), url = at("action") || location.href;
+        var data = formData(form), r = new XMLHttpRequest(), url = at("action") || location.href;
         var get = /^get$/i.test(at("method") || ""), holder = form.parentNode.closest("table") || form;
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         if (get) url += (url.indexOf("?") < 0 ? "?" : "&") + new URLSearchParams(data).toString();
@@ -154,10 +162,25 @@ var care = (function () {
                 document.open(); document.write(text); document.close(); return;
             }
             var fragment = ok && /^\s*</.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
+            // Fields (with no form of their own) that a form's button brings are the form's: they go in before its buttons, in
+            // place of its fields of the same names (a count of its lines).
+            var part = document.createElement("div");
+            part.innerHTML = fragment && submitter && submitter.hasAttribute("formaction") && !/<form/i.test(text) ? text : "";
+            if (part.querySelector("input, select, textarea")) {
+                [].forEach.call(part.querySelectorAll("[name]"), function (f) {
+                    [].slice.call(form.elements).forEach(function (e) { if (e.name === f.name && e.type !== "submit") e.parentNode.removeChild(e); });
+                });
+                var before = form.querySelector("[type=submit]");
+                while (part.firstChild) form.insertBefore(part.firstChild, before && before.parentNode === form ? before : null);
+                return;
+            }
             var page = new XMLHttpRequest();
             page.open("GET", location.href);
             page.onload = function () {
-                var main = document.getElementById("main"), fresh = new DOMParser().parseFromString(page.responseText, "text/html").getElementById("main");
+                var doc = new DOMParser().parseFromString(page.responseText, "text/html"), main = document.getElementById("main"), fresh = doc.getElementById("main");
+                // A notice the action left for the page it led to (a list it redirected to) is its message.
+                var notice = [].filter.call(doc.querySelectorAll("p.notice"), function (p) { return !p.closest("#main"); })[0];
+                if (fragment && notice) { message = notice.textContent; fragment = false; }
                 if (page.status === 200 && main && fresh) {
                     var lists = function (e) { return [].filter.call(e.querySelectorAll("table"), function (t) { return !t.parentNode.closest("table"); }); };
                     var old = lists(main), now = lists(fresh);
@@ -180,7 +203,7 @@ var care = (function () {
     // Calls an action with a form's fields (and the submit button's, and those a "with" map names) by GET or POST;
     // done(answer) receives the answer read as JSON where it is, else its text.
     function ask(url, get, form, submitter, map, done) {
-        var data = form ? new FormData(form) : new FormData(), r = new XMLHttpRequest();
+        var data = form ? formData(form) : new FormData(), r = new XMLHttpRequest();
         if (submitter && submitter.name) data.append(submitter.name, submitter.value);
         Object.keys(map || {}).forEach(function (p) {
             var f = map[p], v = f.charAt(0) === "=" ? f.substring(1) : (form && fieldValues(form, f)) || [""];
@@ -247,9 +270,10 @@ var care = (function () {
                     return el.tagName === "SELECT" && !isNumber(k) && isNumber(String(v[k])) ? { Value: v[k], Text: k } : { Value: k, Text: v[k] };
                 }) : []).forEach(function (item) {
                     var o = document.createElement("option"), k = item && typeof item === "object" ? Object.keys(item) : [];
-                    var pick = function (names, n) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return item[k[n]]; };
-                    o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], 0) : item;
-                    o.textContent = k.length ? pick(["Text", "text", "Name", "name", "Description"], 1) : item;
+                    var pick = function (names, other) { for (var j = 0; j < names.length; j++) if (item[names[j]] !== undefined && item[names[j]] !== null) return item[names[j]]; return other; };
+                    o.value = k.length ? pick(["Value", "value", "ID", "Id", "id"], item[k[0]]) : item;
+                    // Its text, else its second value, unless that is another record's ID (an invoice's transaction type): its value then.
+                    o.textContent = k.length ? pick(["Text", "text", "Name", "name", "Description"], k.length < 2 || /ID$/.test(k[1]) ? o.value : item[k[1]]) : item;
                     o.selected = !!(k.length && item.Selected);
                     el.appendChild(o);
                 });
@@ -280,6 +304,10 @@ var care = (function () {
         // A form marked novalidate (a search) is not checked against the rules of the records it finds.
         var messages = form.noValidate ? [] : check((window.careRules || []).concat(JSON.parse(form.getAttribute("data-rules") || "[]")), function (f) { return fieldValues(form, f); }, function (f) {
             return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
+        });
+        // A field marked data-required (a value the record or action cannot leave empty) is refused empty, whether or not a rule names it.
+        if (!messages.length) messages = [].filter.call(form.elements, function (el) { return el.hasAttribute("data-required") && trim(el.value) === ""; }).map(function (el) {
+            return trim(el.labels && el.labels.length ? el.labels[0].textContent : el.name) + " is required.";
         });
         show(form, messages, "errors");
         if (messages.length) { e.preventDefault(); return; }

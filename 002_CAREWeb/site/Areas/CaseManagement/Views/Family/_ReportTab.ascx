@@ -3,7 +3,7 @@
      Reports area's controller and action. "Name?" is a check box, "Name~v" a hidden value (the family's ID), a field
      whose ViewData holds a SelectList a choice, any other a box showing ViewData(Name). --%>
 <% Dim parts = CStr(Model).Split(" "c) %>
-<form method="post" action="<%= Url.Action(parts(1), parts(0), New With {.Area = "Reports"}) %>" target="_blank">
+<form method="post" action="<%= Url.Action(parts(1), parts(0), New With {.Area = "Reports"}) %>" target="_blank" <% Html.RenderPartial("_FormRules") %>>
 <% For Each f In parts.Skip(2)
        Dim name = f.TrimEnd("?"c).Split("~"c)(0) %>
     <% If f.Contains("~") Then %><%= Html.Hidden(name, f.Split("~"c)(1)) %>

@@ -12,9 +12,9 @@
     <p><label for="EffectiveDate">Effective date</label> <input type="text" id="EffectiveDate" name="EffectiveDate" value="<%= If(adding, "", Model.EffectiveDate.ToShortDateString()) %>" />
        <label for="WeeklyHoursTotal">Weekly hours</label> <input type="text" id="WeeklyHoursTotal" name="WeeklyHoursTotal" value="<%= Model.WeeklyHours %>" />
        <label for="Memo">Memo</label> <input type="text" id="Memo" name="Memo" value="<%= Html.Encode(Model.Memo) %>" /></p>
-    <p><input type="hidden" name="RowCount" value="1" />New line: <% Html.RenderPartial("_NeedScheduleLine", Nothing, New ViewDataDictionary From {{"Line", "1"}}) %></p>
+    <p><input type="hidden" name="RowCount" value="1" /><input type="hidden" name="ScheduleID" value="1" />New line: <% Html.RenderPartial("_NeedScheduleLine", Nothing, New ViewDataDictionary From {{"Line", "1"}}) %></p>
     <input type="submit" value="Save" data-checks='[{"url":"<%= Url.Action("ValidateEffectiveDate") %>","get":true,"with":{"ID":"NeedScheduleID"},"flag":"result","message":"The need has a schedule of this effective date."}]' />
-    <button type="submit" data-call formmethod="get" formaction="<%= Url.Action("DetailNew", New With {.ScheduleID = 1}) %>">Another line</button>
+    <button type="submit" data-call formmethod="get" formaction="<%= Url.Action("DetailNew") %>">Another line</button>
 </form>
 <% If Not adding Then
        For Each line In Model.tblFamilyServiceNeedScheduleDetails %>
