@@ -379,7 +379,7 @@ Public Class FamilyScreenTests
         Assert.Contains("Care on Friday falls on no day of the family\u0027s need schedules.", result)
     End Sub
 
-    ''' <summary>The case file's print tabs post the family's ID to their reports; the employer lookup finds an employer.</summary>
+    ''' <summary>The case file's print tabs post the family's ID to their reports (the application forms with their rules); the employer lookup finds an employer.</summary>
     <Fact>
     Public Sub CaseFilePrintTabsAndEmployerLookupServeTheFamily()
         Dim id = AddFamily("Print" & TestData.UniqueText())
@@ -389,6 +389,8 @@ Public Class FamilyScreenTests
             Dim parts = printTab.Split("|"c), page = Site.GetPage("/CaseManagement/Family/" & parts(0) & "/" & id)
             Assert.Contains("action=""/Reports/" & parts(1) & """", page)
             Assert.Contains("name=""FamilyID"" type=""hidden"" value=""" & id & """", page)
+            ' J023: the application forms opened in place carry the rules their actions set (an effective date that is a date).
+            If {"MELRATIA9600", "EssentialWorkerApplication"}.Contains(parts(0)) Then Assert.Contains("&quot;Kind&quot;:&quot;ValidateDate&quot;,&quot;Field&quot;:&quot;EffectiveDate&quot;", Regex.Match(page, "<form [^>]*>").Value)
         Next
         Dim employer = "Employer" & TestData.UniqueText()
         Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('" & employer & "')")
@@ -517,7 +519,8 @@ Public Class FamilyScreenTests
         Assert.Contains(">" & spec & "<", PageCalls.CallForm(Site, tab, "SpecialistList", "SpecialistStatus", "0"))
     End Sub
 
-    ''' <summary>J045: a need's new schedule of an effective date that the need has is flagged by the check its Save names.</summary>
+    ''' <summary>J045: a need's new schedule of an effective date that the need has is flagged by the check its Save names; its
+    ''' Another line brings a second line's fields with the form's new count of lines, and the Save keeps both lines.</summary>
     <Fact>
     Public Sub NeedScheduleOfATakenEffectiveDateIsFlagged()
         Dim id = AddFamily("Need" & TestData.UniqueText())
@@ -529,6 +532,13 @@ Public Class FamilyScreenTests
         Dim add = Site.GetPage(Link(Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id), "AddSchedule"))
         Assert.Contains("""result"":1", PageCalls.CallCheck(Site, add, "CreateSchedule", "ValidateEffectiveDate", "EffectiveDate", "01/01/2025"))
         Assert.Contains("""result"":0", PageCalls.CallCheck(Site, add, "CreateSchedule", "ValidateEffectiveDate", "EffectiveDate", "02/01/2025"))
+        Dim line = PageCalls.CallButton(Site, add, "CreateSchedule", "DetailNew")
+        Assert.Contains("name=""Hours2""", line)
+        Dim count = Regex.Match(line, "name=""RowCount"" value=""(\d+)""").Groups(1).Value
+        PageCalls.CallForm(Site, add, "CreateSchedule", "EffectiveDate", "02/01/2025", "RowCount", count, "Hours1", "4", "StartTime1", "08:00", "StopTime1", "12:00",
+                           "Hours2", "3", "StartTime2", "13:00", "StopTime2", "16:00", "Friday2", "true")
+        Assert.Equal("3.0000,4.0000", Sql("SELECT string_agg(d.""Hours""::text, ',' ORDER BY d.""Hours"") FROM ""tblFamilyServiceNeedScheduleDetail"" d JOIN ""tblFamilyServiceNeedSchedule"" s USING (""FamilyServiceNeedScheduleID"")
+                                           WHERE s.""FamilyServiceNeedID"" = " & needID & " AND s.""EffectiveDate"" = '2025-02-01'").ToString())
     End Sub
 
     ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of
