@@ -1,9 +1,11 @@
 // CARE's page script, loaded on every page by Views/Shared/_ClientRules.ascx (Site.Master).
 // 1. The controller's client-side rules (ViewData "ClientSideValidations", given here as careRules) are checked
-//    before a form posts: a failed rule's message shows above the form, and the form does not post.
+//    before a form posts: a failed rule's message shows above the form, and the form does not post; so does a field marked
+//    data-required that is empty.
 // 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing), as does a
 //    submit button so marked to its formaction: it is called from here, its outcome (the action's message or text,
 //    else that it is done) shows above the form, and the page's content is read again, so what it lists is up to date.
+//    Fields (not a form or list of their own) that a form's button brings go into that form.
 // 3. Checks: a form, or its submit button, names in data-checks the actions its save depends on, a list of
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
 //    of the answer that is read (else the whole answer), "allow": a key of the answer that lets the save go on,
@@ -162,10 +164,10 @@ var care = (function () {
                 document.open(); document.write(text); document.close(); return;
             }
             var fragment = ok && /^\s*</.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
-            // Fields (with no form of their own) that a form's button brings are the form's: they go in before its buttons, in
-            // place of its fields of the same names (a count of its lines).
+            // Fields (not a form or list of their own) that a form's button brings are the form's: they go in before its buttons,
+            // in place of its fields of the same names (a count of its lines).
             var part = document.createElement("div");
-            part.innerHTML = fragment && submitter && submitter.hasAttribute("formaction") && !/<form/i.test(text) ? text : "";
+            part.innerHTML = fragment && submitter && submitter.hasAttribute("formaction") && !/<(form|table)\b/i.test(text) ? text : "";
             if (part.querySelector("input, select, textarea")) {
                 [].forEach.call(part.querySelectorAll("[name]"), function (f) {
                     [].slice.call(form.elements).forEach(function (e) { if (e.name === f.name && e.type !== "submit") e.parentNode.removeChild(e); });
