@@ -214,6 +214,19 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("<td>2500.0000</td>", page())
     End Sub
 
+    ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next (HolidayListContentPage).</summary>
+    <Fact>
+    Public Sub HolidaysAreListedByPages()
+        Dim tag = TestData.UniqueText()
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/Setup/Holiday"), "href=""([^""]*/Holiday/Add[^""]*)""").Groups(1).Value))
+        Site.Post(FormAction(add), "Date", String.Join(",", Enumerable.Range(1, 21).Select(Function(d) "01/" & d.ToString("00") & "/1950")), "Name", tag, "Federal", "false")
+        Dim page = Site.GetPage("/Setup/Holiday")
+        Assert.Equal(20, Regex.Matches(page, "/Setup/Holiday/Edit/").Count)
+        Dim nextPage = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(page, "<p class=""pages"">.*?href=""([^""]*HolidayListContentPage[^""]*)""", RegexOptions.Singleline).Groups(1).Value))
+        Assert.Contains("<td>1/1/1950</td><td>" & tag & "</td>", nextPage)
+        AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""Holiday"" = @p0", tag)
+    End Sub
+
     ''' <summary>J280: a row added to an income scale of a date through its page's Add link, listed there in place.</summary>
     <Fact>
     Public Sub EligibilityScaleOfADateIsAddedToAndListed()
@@ -243,10 +256,13 @@ Public Class SetupScreenTests
         Dim description = Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", "Care " & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
         Dim detail = Site.Post("/Setup/RateBook/CreateDetailRate", "RateBookID", book, "RateBookDetailID", "0", "DescriptionID", description, "RateBookDetailDisplay", "1", "Mode", "Add", "NewEffectiveDate", "01/01/2036")
         Dim detailID = Regex.Match(detail, "id=""RateBookDetailRate_RateBookDetailID"" name=""RateBookDetailID"" value=""(\d+)""").Groups(1).Value
-        Site.Post("/Setup/RateBook/SaveRateBookDetailRate", "RateBookDetailID", detailID, "EffectiveDate", "01/01/2036", "RateDisplay", "1", "StartAge", "0", "StopAge", "24", "FullTimeRateDaily", "45.5")
+        Dim ratesPage = "/Setup/RateBook/RateBookDetailRate?RateBookDetailID=" & detailID & "&EffectiveDate=01/01/2036&RateBookDetailDisplay=1"
+        ' J312: the rates page adds an age bracket's rates through its Add link (NewDetailRate), whose form holds the detail and date.
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage(ratesPage), "href=""([^""]*/NewDetailRate\?[^""]*)""").Groups(1).Value))
+        Assert.Contains("45.5000", CallForm(Site, add, "SaveRateBookDetailRate", "StartAge", "0", "StopAge", "24", "FullTimeRateDaily", "45.5"))
 
         ' The rates page renders its listing (RateBookDetailRateListing), whose rows link the token actions.
-        Dim rates = Site.GetPage("/Setup/RateBook/RateBookDetailRate?RateBookDetailID=" & detailID & "&EffectiveDate=01/01/2036&RateBookDetailDisplay=1")
+        Dim rates = Site.GetPage(ratesPage)
         Dim Link = Function(action As String) WebUtility.HtmlDecode(Regex.Match(rates, "href=""(/Setup/RateBook/" & action & "\?TokenID=0.0000_24.0000&[^""]+)""").Groups(1).Value)
         Dim shown = Site.GetPage(Link("ShowRateBookDetailRate"))
         Assert.Contains("45.5", shown)
@@ -350,6 +366,8 @@ Public Class SetupScreenTests
         Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
         Dim AddSchool = Function() Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
         Dim school = AddSchool(), attended = AddSchool()
+        ' The schools' search shows a typed ID's school (Find).
+        Assert.Contains("""name"":""School " & tag & """", Site.Fill(Site.GetPage("/Setup/School"), "id", school))
         Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
         Dim track = CInt(AttendanceFeeData.Scalar("SELECT ""SchoolTrackID"" FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0", CInt(school)))
         Site.Post("/Setup/SchoolTrackVacation/Create?parentId=" & track, "SchoolTrackID", track.ToString(), "Name", "Break " & tag, "StartDate", "03/01/2026", "StopDate", "03/05/2026")
@@ -359,6 +377,22 @@ Public Class SetupScreenTests
         AttendanceFeeData.Execute("INSERT INTO ""tlnkChildSchool"" (""ChildID"", ""SchoolID"") VALUES (@p0, @p1)", New AttendanceFeeData().ChildID, CInt(attended))
         Site.Post("/Setup/School/Delete/" & attended & "?parentId=" & district)
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchool"" WHERE ""SchoolID"" = @p0", CInt(attended))))
+    End Sub
+
+    ''' <summary>J324, J325: a school's hours and tracks pages open one of them in place (Information), a track with its vacations.</summary>
+    <Fact>
+    Public Sub ASchoolsHoursAndTrackOpenInPlace()
+        Dim tag = TestData.UniqueText()
+        Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=0", "Name", "School " & tag, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
+        Site.Post("/Setup/SchoolHours/Create?parentId=" & school, "SchoolID", school, "Name", "Hours " & tag, "MondayHours", "false")
+        Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
+        Dim hours = AttendanceFeeData.Scalar("SELECT ""SchoolHoursID"" FROM ""tlkpSchoolHours"" WHERE ""SchoolID"" = @p0", CInt(school)).ToString()
+        Dim track = AttendanceFeeData.Scalar("SELECT ""SchoolTrackID"" FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0", CInt(school)).ToString()
+        Site.Post("/Setup/SchoolTrackVacation/Create?parentId=" & track, "SchoolTrackID", track, "Name", "Break " & tag, "StartDate", "03/01/2026", "StopDate", "03/05/2026")
+        Assert.Contains("Hours " & tag, SendForm(Site.GetPage("/Setup/SchoolHours?parentId=" & school), "SchoolHours/Information", True, "id", hours))
+        Dim information = SendForm(Site.GetPage("/Setup/SchoolTrack?parentId=" & school), "SchoolTrack/Information", True, "id", track)
+        Assert.Contains("Track " & tag, information)
+        Assert.Contains("<td>Break " & tag & "</td>", information)
     End Sub
 
     ''' <summary>J265: a document category that a family document files under is refused (the database's key).</summary>
@@ -375,12 +409,13 @@ Public Class SetupScreenTests
     <Fact>
     Public Sub AgencyIsAddedGivenALogoEditedAndDeleted()
         Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
-        PostWithFiles("/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
+        PostWithFiles(Site.GetPage("/Setup/Agency/Add"), "/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
         Dim id = Regex.Match(Site.GetPage("/Setup/Agency"), "<td>" & name & "</td>.*?/Setup/Agency/Edit/(\d+)\?", RegexOptions.Singleline).Groups(1).Value
-        Assert.Contains("No logo is stored.", Site.GetPage("/Setup/Agency/Edit/" & id))
+        Dim page = Site.GetPage("/Setup/Agency/Edit/" & id)
+        Assert.Contains("No logo is stored.", page)
 
-        ' Update saves the uploaded logo for the agency (SaveLogo), and DeleteLogo clears it.
-        PostWithFiles("/Setup/Agency/Update/" & id, "logo", "AgencyID", id, "Name", name & "E", "Inactive", "false")
+        ' J248: Update saves the logo chosen in the form's uploads (AgencyLogo renders them; SaveLogo reads them), and DeleteLogo clears it.
+        PostWithFiles(page, "/Setup/Agency/Update/" & id, "logo", "AgencyID", id, "Name", name & "E", "Inactive", "false")
         Dim edit = Site.GetPage("/Setup/Agency/Edit/" & id)
         Assert.Contains("value=""" & name & "E""", edit)
         Assert.Contains("A logo is stored.", edit)
@@ -390,15 +425,17 @@ Public Class SetupScreenTests
         Assert.Contains("successfully deleted", Site.Post("/Setup/Agency/Delete/" & id))
     End Sub
 
-    ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) and no signatures.</summary>
-    Private Function PostWithFiles(path As String, logo As String, ParamArray fields As String()) As String
+    ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) in its first upload and no other files.</summary>
+    Private Function PostWithFiles(page As String, path As String, logo As String, ParamArray fields As String()) As String
         Dim boundary = "care" & Guid.NewGuid().ToString("N")
         Dim body As New System.Text.StringBuilder
         For i = 0 To fields.Length - 2 Step 2
             body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & fields(i) & """" & vbCrLf & vbCrLf & fields(i + 1) & vbCrLf)
         Next
-        For Each slot In {"Filepath", "Signature1", "Signature2"}
-            Dim content = If(slot = "Filepath", logo, Nothing)
+        Dim slots = Regex.Matches(page, "<input type=""file"" id=""\w+"" name=""(\w+)""").Cast(Of Match)().Select(Function(m) m.Groups(1).Value).ToList()
+        Assert.Equal(3, slots.Count)
+        For Each slot In slots
+            Dim content = If(slot = slots(0), logo, Nothing)
             body.Append("--" & boundary & vbCrLf & "Content-Disposition: form-data; name=""" & slot & """; filename=""" & If(content Is Nothing, "", "logo.png") & """" & vbCrLf & "Content-Type: image/png" & vbCrLf & vbCrLf & content & vbCrLf)
         Next
         body.Append("--" & boundary & "--" & vbCrLf)

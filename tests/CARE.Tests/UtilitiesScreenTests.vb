@@ -71,6 +71,10 @@ Public Class UtilitiesScreenTests
         Assert.Contains("<form data-call method=""get"" action=""/Utilities/Security/MaxActiveUsersReached"">", page)
         Assert.Contains("""maxActiveUsersReached"":", Site.GetPage("/Utilities/Security/MaxActiveUsersReached"))
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Security/UserSettings""><input type=""hidden"" name=""id"" value=""{userID}"" />", page)
+        ' The user's settings, opened in place, refuse another user's logon before they are saved (the users' UserExists), not its own.
+        Dim settings = Site.GetPage("/Utilities/Security/UserSettings?id=" & userID.ToString())
+        Assert.Equal("true", CallCheck(Site, settings, "Group/UserSettings", "UserExists", "Logon", "admin"))
+        Assert.Equal("false", CallCheck(Site, settings, "Group/UserSettings", "UserExists"))
         Assert.Contains($"<form data-call method=""get"" action=""/Utilities/Group/Edit""><input type=""hidden"" name=""Id"" value=""{groupID}"" />", page)
         ' A name another group has is refused on New and Edit: each form names GroupExists, which care.js calls before it posts.
         Dim Check = Function(fragment As String, query As String) Site.GetPage(Regex.Match(fragment, "data-checks='\[\{""url"":""([^""]+GroupExists)""").Groups(1).Value & query).ToLower()
@@ -167,7 +171,12 @@ Public Class UtilitiesScreenTests
     <Fact>
     Public Sub UsersAreFoundAndTheirLocksCleared()
         Dim logon = NewUser(1, Nothing)
-        Assert.Contains(">" & logon & "</a>", Site.GetPage("/Utilities/User/Search?Name=&UserName=" & logon))
+        ' The users' page renders its search (ShowSearch), which finds the user.
+        Assert.Contains(">" & logon & "</a>", CallForm(Site, Site.GetPage("/Utilities/User"), "User/Search", "UserName", logon))
+        ' A logon in use is refused before the new user is saved (UserExists, called by care.js as the Add form names it).
+        Dim add = Site.GetPage("/Utilities/User/Add")
+        Assert.Equal("true", CallCheck(Site, add, "User/Create", "UserExists", "Logon", logon))
+        Assert.Equal("false", CallCheck(Site, add, "User/Create", "UserExists", "Logon", logon & "x"))
         Dim userID = CInt(Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon))
         Sql("INSERT INTO ""tsysLock"" (""Item"", ""Locked"", ""UserID"") VALUES (@p0, true, @p1)", "lock" & logon, userID)
         Assert.Contains("lock" & logon, Site.GetPage("/Utilities/User/Show/" & userID))
@@ -242,6 +251,13 @@ Public Class UtilitiesScreenTests
         Assert.Contains("""docs"":{", Site.Fill(page, "LanguageID", "1", "ObjectTypeID", "0"))
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/SetFamilyList"">", page)
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SMSUtility/ClearFamilyList"">", page)
+        ' Its filter lists a provider's classrooms (Classrooms) and the specialists of a status (Specailist); the worklist is set anew in place (ReinitializeFamilyList).
+        Dim providerID = New AttendanceFeeData().ProviderID
+        Dim room = Sql("INSERT INTO ""tblClassroom"" (""ProviderID"", ""ClassName"", ""MentalHealthCare"") VALUES (@p0, @p1, false) RETURNING ""ClassroomID""", providerID, "Room " & familyID)
+        Assert.Contains("{""id"":" & room.ToString() & ",""name"":""Room " & familyID & """}", Site.Fill(page, "ProviderID", providerID.ToString()))
+        Dim specialist = NewSpecialist()
+        Assert.Contains("{""id"":" & specialist & ",", Site.Fill(page, "SpecialistStatus", "1"))
+        Assert.Contains("""assigned"":[", CallForm(Site, page, "SMSUtility/ReinitializeFamilyList", "SpecialistID", specialist.ToString()))
         Assert.Equal("True", Site.Post("/Utilities/SMSUtility/ClearFamilyList"))
     End Sub
 

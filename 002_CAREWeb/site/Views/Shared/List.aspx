@@ -16,7 +16,17 @@
         Next
     %>
     <h2><%= Html.Encode(If(ViewData("SetupItemDisplay"), ViewContext.RouteData.Values("controller"))) %></h2>
-    <p><a href="<%= Url.Action("Add", New With {.parentId = ViewData("parentId")}) %>">Add</a></p>
+    <% ' A listing's rows are added through the controller's New action that takes the listing's parameters (NewDetailRate
+       ' for RateBookDetailRateListing), given as the list has them, else from the request; other lists, through Add.
+       Dim adds = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) content.EndsWith("Listing") AndAlso m.Name.StartsWith("New") AndAlso
+           m.GetParameters().Select(Function(q) q.Name).SequenceEqual(method.GetParameters().Select(Function(q) q.Name)))
+       Dim added = New RouteValueDictionary(values)
+       If adds IsNot Nothing Then
+           For Each p In adds.GetParameters().Where(Function(q) Not added.ContainsKey(q.Name))
+               added(p.Name) = Request(p.Name)
+           Next
+       End If %>
+    <p><a href="<%= If(adds Is Nothing, Url.Action("Add", New With {.parentId = ViewData("parentId")}), Url.Action(adds.Name, added)) %>">Add</a></p>
     <% Html.RenderAction(content, values)
        ' An effective date's list: the controller's own add and edit for that date (AddRank, EditRank, AddFee ...) and
        ' the deletion of that date's schedule (DeleteRankSchedule ..., called in place), their fields from the ViewData values of their names.

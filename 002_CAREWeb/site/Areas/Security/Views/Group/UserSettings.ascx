@@ -1,6 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.User)" %>
 <h3>User settings: <%= Html.Encode(Model.Logon) %></h3>
-<form data-call method="post" action="<%= Url.Action("UserSettings", "Group", New With {.area = "Security"}) %>">
+<%-- A logon that another user has is refused before the settings are saved (the users' UserExists). --%>
+<form data-call method="post" action="<%= Url.Action("UserSettings", "Group", New With {.area = "Security"}) %>" data-checks='[{"url":"<%= Url.Action("UserExists", "User", New With {.area = "Utilities"}) %>","get":true,"with":{"logon":"Logon"},"message":"The username is already in use."}]'>
     <input type="hidden" name="id" value="<%= Model.ID %>" />
     <p><label for="Logon">Logon</label> <%= Html.TextBox("Logon", Model.Logon) %></p>
     <p><label for="ASPPassword">Password</label> <%= Html.Password("ASPPassword", ViewData("ASPPassword")) %></p>

@@ -4,7 +4,7 @@
     <form method="post" enctype="multipart/form-data" action="<%= Url.Action("Create", New With {.parentId = ViewData("parentId")}) %>">
         <input type="hidden" name="AgencyID" value="0" />
         <% Html.RenderPartial("_Fields", Model) %>
-        <% Html.RenderPartial("LogoSelection") %>
+        <% Html.RenderAction("AgencyLogo") %>
         <input type="submit" value="Save" />
     </form>
     <% Html.RenderPartial("_BackLink") %>

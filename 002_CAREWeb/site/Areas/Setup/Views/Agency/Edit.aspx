@@ -6,7 +6,7 @@
         <input type="hidden" name="AgencyID" value="<%= id %>" />
         <% Html.RenderPartial("_Fields", Model) %>
         <p><%= If(CBool(If(ViewData("LogoStored"), False)), "A logo is stored.", "No logo is stored.") %></p>
-        <% Html.RenderPartial("LogoSelection") %>
+        <% Html.RenderAction("AgencyLogo") %>
         <input type="submit" value="Save" />
     </form>
     <% For Each slot In {"Filepath", "Signature1", "Signature2"} %>

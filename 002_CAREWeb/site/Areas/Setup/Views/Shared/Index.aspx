@@ -6,7 +6,10 @@
     <h2><%= Html.Encode(ViewData("SetupItemDisplay")) %></h2>
     <p><a href="<%= Url.Action("Add", New With {.parentId = parentId}) %>">Add <%= Html.Encode(ViewData("SetupItemDisplay")) %></a></p>
     <% If ViewContext.Controller.GetType().GetMethod("ShowSearch") IsNot Nothing Then Html.RenderPartial("_Search") %>
-    <% Html.RenderAction("ListContent", New With {.parentId = parentId}) %>
+    <% ' The list: the screen's own paged list where it has one of the parent alone (HolidayListContent), else ListContent.
+       Dim own = CStr(ViewContext.RouteData.Values("controller")) & "ListContent"
+       Dim paged = ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = own AndAlso m.GetParameters().All(Function(q) q.Name = "parentId"))
+       Html.RenderAction(If(paged, own, "ListContent"), New With {.parentId = parentId}) %>
     <%
         ' The screen's other views: its list by effective date, its copy criteria, the holiday selector, the track copy.
         For Each other In ViewContext.Controller.GetType().GetMethods().Select(Function(m) m.Name).Distinct().Where(Function(n) n = "ListByEffectiveDate" OrElse n = "HolidaySelector" OrElse n = "Copy" OrElse (n.StartsWith("Copy") AndAlso n.EndsWith("Criteria")))

@@ -7,14 +7,18 @@
         <label for="DivisionID">Division ID</label> <input type="text" id="DivisionID" name="DivisionID" />
         <label for="ZipCode">Zip code</label> <input type="text" id="ZipCode" name="ZipCode" />
         <label for="IncludeEmergencyContacts">Emergency contacts</label> <select id="IncludeEmergencyContacts" name="IncludeEmergencyContacts"><option value="0">No</option><option value="1">Yes</option></select>
+        <label for="ProviderID">Provider ID</label> <input type="text" id="ProviderID" name="ProviderID" />
+        <label for="Classroom">Classroom</label> <select id="Classroom" name="Classroom" data-fill="<%= Url.Action("Classrooms") %>" data-get data-on="ProviderID" data-with='{"providerID":"ProviderID"}'><option value=""></option></select>
+        <label for="SpecialistStatus">Specialists</label> <select id="SpecialistStatus" name="SpecialistStatus"><option value=""></option><option value="1">Active</option><option value="0">Inactive</option><option value="2">All</option></select>
+        <label for="Specialist">Specialist</label> <select id="Specialist" name="Specialist" data-fill="<%= Url.Action("Specailist") %>" data-get data-key="specialist" data-on="SpecialistStatus" data-with='{"status":"SpecialistStatus"}'><option value=""></option></select>
         <label for="LanguageID">Language ID</label> <input type="text" id="LanguageID" name="LanguageID" />
         Its templates: <span data-fill="<%= Url.Action("RequerySMSTemplatesByLanguage") %>" data-get data-key="docs" data-on="LanguageID"></span>
         <input type="button" id="Find" value="Find" />
     </form>
     <p><label for="Template">Template</label> <select id="Template"><option value=""></option></select></p>
     <% Html.RenderPartial("_SendForm", New List(Of CAREData.SMSUtility_lstFamilyProvider_Result)) %>
-    <%-- The worklist of families (SetFamilyList for a specialist's families, or cleared). --%>
-    <% For Each a In {"SetFamilyList", "ClearFamilyList"}
+    <%-- The worklist of families (SetFamilyList for a specialist's families, ReinitializeFamilyList: set anew and listed, or cleared). --%>
+    <% For Each a In {"SetFamilyList", "ReinitializeFamilyList", "ClearFamilyList"}
            Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", a}})
        Next %>
     <script type="text/javascript">

@@ -2,5 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Users</h2>
     <p><%= Html.ActionLink("Add user", "Add") %></p>
-    <% Html.RenderPartial("_Search") %>
+    <% Html.RenderAction("ShowSearch") %>
 </asp:Content>

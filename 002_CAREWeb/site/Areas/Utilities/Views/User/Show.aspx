@@ -1,7 +1,7 @@
 <%@ Page Title="User" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage(Of CAREData.User)" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>User <%= Html.Encode(Model.Logon) %></h2>
-    <form method="post" action="<%= Url.Action("Update", New With {.id = Model.ID}) %>">
+    <form method="post" action="<%= Url.Action("Update", New With {.id = Model.ID}) %>" data-checks='[{"url":"<%= Url.Action("UserExists") %>","get":true,"with":{"logon":"Logon","id":"UserID"},"message":"The username is already in use."}]'>
         <input type="hidden" name="UserID" value="<%= Model.ID %>" />
         <input type="hidden" name="InitialLogon" value="<%= Html.AttributeEncode(Model.Logon) %>" />
         <input type="hidden" name="DivisionID_Criteria" value="<%= Model.DivisionID %>" />

@@ -1,0 +1,4 @@
+<%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
+<%-- One of the school's hours records (Information: its name and each weekday's hours), opened in place. --%>
+<% ViewData("parentId") = If(Request.QueryString("parentId"), "0")
+   Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", "Information"}, {"FormMethod", "get"}, {"FormCall", True}}) %>
