@@ -222,8 +222,8 @@ Public Class SetupScreenTests
         Site.Post(FormAction(add), "Date", String.Join(",", Enumerable.Range(1, 21).Select(Function(d) "01/" & d.ToString("00") & "/1950")), "Name", tag, "Federal", "false")
         Dim page = Site.GetPage("/Setup/Holiday")
         Assert.Equal(20, Regex.Matches(page, "/Setup/Holiday/Edit/").Count)
-        Dim nextPage = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(page, "<p class=""pages"">.*?href=""([^""]*HolidayListContentPage[^""]*)""", RegexOptions.Singleline).Groups(1).Value))
-        Assert.Contains("<td>1/1/1950</td><td>" & tag & "</td>", nextPage)
+        Dim lastPage = Site.GetPage(WebUtility.HtmlDecode(Regex.Matches(Regex.Match(page, "<p class=""pages"">.*?</p>", RegexOptions.Singleline).Value, "href=""([^""]*HolidayListContentPage[^""]*)""").Cast(Of Match)().Last().Groups(1).Value))
+        Assert.Contains("<td>1/1/1950</td><td>" & tag & "</td>", lastPage)
         AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""Holiday"" = @p0", tag)
     End Sub
 
@@ -383,7 +383,8 @@ Public Class SetupScreenTests
     <Fact>
     Public Sub ASchoolsHoursAndTrackOpenInPlace()
         Dim tag = TestData.UniqueText()
-        Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=0", "Name", "School " & tag, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
+        Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
+        Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
         Site.Post("/Setup/SchoolHours/Create?parentId=" & school, "SchoolID", school, "Name", "Hours " & tag, "MondayHours", "false")
         Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
         Dim hours = AttendanceFeeData.Scalar("SELECT ""SchoolHoursID"" FROM ""tlkpSchoolHours"" WHERE ""SchoolID"" = @p0", CInt(school)).ToString()
