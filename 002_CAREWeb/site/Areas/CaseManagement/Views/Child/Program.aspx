@@ -9,6 +9,7 @@
 <h4><%= c %> notice</h4>
 <form data-call method="get" action="<%= Url.Action("GenerateNOAOption_NewProgram", c) %>"><select name="ProgramNew"><option value="true">New program</option><option value="false">Changed program</option></select> <input type="submit" value="Notice option" /></form>
 <form data-call method="get" action="<%= Url.Action("NOATemplateSelection", c) %>"><%= Html.Hidden("ChildID", Model.ID) %><%= Html.Hidden("NOACategoryCode", "CHILD") %>
-    <label>EffectiveDate <input type="text" name="EffectiveDate" data-required="data-required" /></label> <label>GenerateNOAOption <input type="text" name="GenerateNOAOption" value="1" data-required="data-required" /></label> <input type="submit" value="Notice templates" /></form>
+    <label>EffectiveDate <input type="text" name="EffectiveDate" data-required="data-required" /></label> <label>GenerateNOAOption <input type="text" name="GenerateNOAOption" value="1" data-required="data-required" /></label> <input type="submit" value="Notice templates" />
+    <button type="submit" data-call formaction="<%= Url.Action("NOATemplateCount", c) %>">Template count</button></form>
 <% Next %>
 </asp:Content>

@@ -8,4 +8,5 @@
         <select name="SpecialistStatus"><option value="1">Active</option><option value="0">Inactive</option><option value="2">All</option></select>
         <input type="submit" value="List the specialists" />
     </form>
+    <form data-call method="get" action="<%= Url.Action("FamilyPrimarySpecialist", "FamilySpecialist", New With {.Area = "CaseManagement", .familyID = Model.ID}) %>"><input type="submit" value="Primary specialist" /></form>
 </asp:Content>
