@@ -12,6 +12,7 @@
     <% For Each task In Model.FamilyComplianceTasks %>
     <tr><td><%= Html.Encode(task.ComplianceTask.Name) %></td><td><%= Html.Encode(task.Memo) %></td>
         <td><%= If(task.CompletionDate.HasValue, task.CompletionDate.Value.ToShortDateString(), "") %></td>
-        <td><a href="<%= Url.Action("EditComplianceTask", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .familyComplianceTaskID = task.ID}) %>">Edit</a></td></tr>
+        <td><a href="<%= Url.Action("EditComplianceTask", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = "", .familyComplianceTaskID = task.ID}) %>">Edit</a>
+            <form data-call method="post" action="<%= Url.Action("MarkComplete", "FamilyComplianceTask", New With {.familyID = ViewData("FamilyID"), .familyComplianceID = Model.ID, .familyComplianceTaskID = task.ID}) %>"><input type="submit" value="Mark complete" /></form></td></tr>
     <% Next %>
 </table>
