@@ -51,7 +51,9 @@
 <%      Else %>
 <%          ' A date or number that cannot be nothing is marked data-required: its rules (care.js) then fail when it is empty.
             Dim attributes As New Dictionary(Of String, Object) From {{"class", If(pt Is GetType(Date), "date", If(pt.IsPrimitive OrElse pt Is GetType(Decimal), "number", "text"))}}
-            If p.PropertyType.IsValueType AndAlso pt Is p.PropertyType Then attributes("data-required") = "data-required" %>
+            If p.PropertyType.IsValueType AndAlso pt Is p.PropertyType Then attributes("data-required") = "data-required"
+            ' A screen's own attributes for the field (ViewData "FieldAttributes_<name>"), such as the data helper that fills it (care.js data-fill).
+            For Each a In If(TryCast(ViewData("FieldAttributes_" & p.Name), IDictionary(Of String, Object)), New Dictionary(Of String, Object)) : attributes(a.Key) = a.Value : Next %>
             <%= Html.TextBox(p.Name, text, attributes) %>
 <%      End If %>
         </td>

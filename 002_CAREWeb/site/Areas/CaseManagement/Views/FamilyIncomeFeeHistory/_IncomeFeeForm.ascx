@@ -1,13 +1,14 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.FamilyIncomeFeeHistory)" %>
 <%-- An income/fee record's form (FamilyIncomeFeeHistoryController): Add posts to Create, Show to Update, with the fields
      BindModel binds (the totals, rank and percentile as last calculated, ViewData FamilyFees and FoodProgramEligibility); InitialStateMedian as one value (BindModel reads it with CBool); FamilyFeeScheduleDate only for a
-     user who may see fee schedules (without it BindModel takes the date from the family's schedule). --%>
+     user who may see fee schedules (without it BindModel takes the date from the family's schedule). Before it saves, the
+     family's other records are checked for its dates (ValidateEffectiveDates). --%>
 <% Dim d = Function(v As Object) If(v Is Nothing OrElse CDate(v) = Date.MinValue, "", CDate(v).ToShortDateString())
    Dim familyID = If(Model.FamilyID > 0, Model.FamilyID, ViewData("parentId"))
    Dim assessments = CType(ViewContext.Controller, Object).ReturnIncomeAssessments()
    Dim fees = ViewData("FamilyFees"), food = ViewData("FoodProgramEligibility") %>
 <% Html.RenderPartial("_ValidationErrors") %>
-<form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>"<% If Model.ID > 0 Then %> data-checks='[{"url":"<%= Url.Action("CheckIncomeExceedsMaxPercent") %>","get":true,"flag":"IncomeExcess","with":{"familyIncomeFeeHistoryID":"=<%= Model.ID %>"},"message":"The family&#39;s income exceeds the maximum percent of the state median income."}]'<% End If %>>
+<form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>" data-checks='[{"url":"<%= Url.Action("ValidateEffectiveDates", New With {.id = CType(Nothing, Object)}) %>","get":true,"flag":"duplicateResult","with":{"ID":"=<%= Model.ID %>","IncomeEffectiveDate":"EffectiveDate","FeeEffectiveDate":"FamilyFeeEffectiveDate","FoodProgramCertDate":"FoodProgramCertDate","incomeAssessment":"IncomeAssessment"},"message":"Another income and fee record of the family has this income effective date, fee effective date or food program cert date."}<% If Model.ID > 0 Then %>,{"url":"<%= Url.Action("CheckIncomeExceedsMaxPercent") %>","get":true,"flag":"IncomeExcess","with":{"familyIncomeFeeHistoryID":"=<%= Model.ID %>"},"message":"The family&#39;s income exceeds the maximum percent of the state median income."}<% End If %>]'>
     <%= Html.Hidden("FamilyID", familyID) %>
     <%= Html.Hidden("IncomeTotal", If(fees Is Nothing, If(Model.IncomeTotal, 0), fees.IncomeTotal)) %> <%= Html.Hidden("FoodProgramIncomeTotal", If(food Is Nothing, If(Model.FoodProgramIncomeTotal, 0), food.IncomeTotal)) %>
     <%= Html.Hidden("Rank", If(fees Is Nothing, Model.Rank, fees.Rank)) %> <%= Html.Hidden("Percentile", If(fees Is Nothing, Model.Percentile, fees.Percentile)) %>
