@@ -4,4 +4,5 @@
     <h3>Service needs</h3>
     <p><a href="<%= Url.Action("Add", "FamilyServiceNeed", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilyServiceNeed", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
+    <form data-call method="get" action="<%= Url.Action("NeedListContent", "FamilyServiceNeed", New With {.Area = "CaseManagement", .parentId = Model.ID}) %>"><input type="submit" value="List by pages" /></form>
 </asp:Content>

@@ -22,16 +22,17 @@
     <p><input type="hidden" name="ContactRowCount" value="1" />New contact: <input type="text" name="ContactName1" />
        type ID <input type="text" name="ContactTypeID1" />
        phone <input type="text" name="PhoneNumber1" /> ext. <input type="text" name="Extension1" /></p>
-    <% If adding Then Html.RenderPartial("_ScheduleInfo", New CAREData.FamilyServiceNeedSchedule) %>
+    <% If adding Then Html.RenderAction("ScheduleInfo", New With {.parentid = ViewData("parentId")}) %>
     <input type="submit" value="Save" />
 </form>
-<%-- The need's contacts, each changed (FamilyServiceNeedContacts/UpdateDetail: id and the line's fields) or deleted (DeleteDetail). --%>
+<%-- The need's contacts, each changed (FamilyServiceNeedContacts/UpdateDetail: id and the line's fields), its details asked
+     (ContactDetails) or deleted (DeleteDetail, in place). --%>
 <% For Each c As CAREData.FamilyServiceNeedContact In If(ViewData("Contacts"), New List(Of CAREData.FamilyServiceNeedContact)) %>
 <form method="post" action="<%= Url.Action("UpdateDetail", "FamilyServiceNeedContacts") %>">
     <input type="hidden" name="id" value="<%= c.ID %>" />
     <p>Contact <%= Html.TextBox("ContactName", c.ContactName, New With {.id = "ContactName_" & c.ID}) %> type ID <%= Html.TextBox("ContactTypeID", c.CommTypeID, New With {.id = "ContactTypeID_" & c.ID}) %>
        phone <%= Html.TextBox("PhoneNumber", c.PhoneNumber, New With {.id = "PhoneNumber_" & c.ID}) %> ext. <%= Html.TextBox("Extension", c.Extension, New With {.id = "Extension_" & c.ID}) %>
-       <input type="submit" value="Update contact" /></p>
+       <input type="submit" value="Update contact" /> <button type="submit" data-call formaction="<%= Url.Action("ContactDetails", "FamilyServiceNeed", New With {.id = c.ID, .parentId = CType(Nothing, Object)}) %>">Details</button></p>
 </form>
-<form method="post" action="<%= Url.Action("DeleteDetail", "FamilyServiceNeedContacts", New With {.id = c.ID}) %>"><input type="submit" value="Delete contact" /></form>
+<form data-call method="post" action="<%= Url.Action("DeleteDetail", "FamilyServiceNeedContacts", New With {.id = c.ID}) %>"><input type="submit" value="Delete contact" /></form>
 <% Next %>
