@@ -130,12 +130,13 @@ Public Class ChildProviderScreenTests
             db.FamilyNOATemplates.AddObject(New FamilyNOATemplate With {.FamilyNOATypeID = type.ID, .FamilyNOACategoryID = category.ID, .NOAText = text})
             db.SaveChanges()
         End Using
-        Dim query = "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=" & code
-        Assert.Contains("""count"":1", Site.GetPage("/CaseManagement/ChildProgram/NOATemplateCount" & query))
+        Dim typed = {"EffectiveDate", "01/01/2027", "NOACategoryCode", code}
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
+        Assert.Contains("""count"":1", PageCalls.CallButton(Site, tab, "ChildProgram/NOATemplateSelection", "ChildProgram/NOATemplateCount", typed))
         Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
-        Assert.Contains(text, Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/NOATemplateSelection") & query & "&GenerateNOAOption=1"))
-        Dim generated = Site.GetPage("/CaseManagement/ChildProgram/GenerateNOA" & query & "&TemplateID=0")
+        Dim templates = PageCalls.CallForm(Site, tab, "ChildProgram/NOATemplateSelection", typed)
+        Assert.Contains(text, templates)
+        Dim generated = PageCalls.CallForm(Site, templates, "ChildProgram/GenerateNOA", "TemplateID", "0")
         Dim noaID = CInt(Regex.Match(generated, """NOAID"":(\d+)").Groups(1).Value)
         Using db As New CAREEntities
             Dim noa = db.FamilyNOAs.Single(Function(n) n.ID = noaID)
@@ -541,6 +542,7 @@ Public Class ChildProviderScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
         Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/GenerateNOAOption_NewProgram") & "?ProgramNew=false"))
         Assert.Contains("NOA templates: 0", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/NOATemplateSelection") & "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=CHILD&GenerateNOAOption=1"))
+        Assert.Contains("""count"":0", PageCalls.CallButton(Site, tab, "ChildProgramSchedule/NOATemplateSelection", "ChildProgramSchedule/NOATemplateCount", "EffectiveDate", "01/01/2027"))
         Using db As New CAREEntities
             Assert.Equal(programID, db.Children.Single(Function(c) c.ID = childID).DefaultProgramID.Value)
         End Using

@@ -100,20 +100,21 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>The family fee of an income record: its income total picks the highest bracket it reaches in the
-    ''' family's fee schedule, for its family size (FamilyIncomeFeeHistory/CalculateFamilyFees).</summary>
+    ''' family's fee schedule, for its family size (FamilyIncomeFeeHistory/CalculateFamilyFees, and its totals, from the record's page).</summary>
     <Fact>
     Public Sub FamilyFeeIsCalculatedFromTheIncomeBracket()
         Dim id = AddFamily("Fee" & TestData.UniqueText())
         AddFeeSchedule(id)
         Dim incomeFeeID = AddIncomeRecord(id, "2024-01-01", 1500, 1000)
 
-        Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/CalculateFamilyFees"
-        Dim fee = Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString())
+        Dim show = Site.GetPage("/CaseManagement/Family/" & id & "/IncomeFee/Show/" & incomeFeeID)
+        Dim fee = PageCalls.CallForm(Site, show, "IncomeFee/CalculateFamilyFees")
         Assert.Contains("""IncomeTotal"":2500", fee)
         Assert.Contains("""FTFee"":5.0000,""PTFee"":3.0000,""Rank"":1", fee)
 
         Sql("UPDATE ""tlnkFamilyIncome"" SET ""IncomeAmount"" = 2000 WHERE ""IncomeFeeID"" = " & incomeFeeID & " AND ""IncomeAmount"" = 1500")
-        Assert.Contains("""FTFee"":10.0000,""PTFee"":6.0000,""Rank"":2", Site.Post(path, "FamilyID", id.ToString(), "familyIncomeFeeHistoryID", incomeFeeID.ToString()))
+        Assert.Contains("""FTFee"":10.0000,""PTFee"":6.0000,""Rank"":2", PageCalls.CallForm(Site, show, "IncomeFee/CalculateFamilyFees"))
+        Assert.Contains("""FamilyFees"":{""IncomeTotal"":3000", PageCalls.CallButton(Site, show, "IncomeFee/CalculateFamilyFees", "IncomeFee/CalculateIncomeTotals"))
     End Sub
 
     ''' <summary>Gives a family its own fee schedule for size 3: income 2000 brings fees 5/3 (rank 1, 40th percentile),
@@ -390,25 +391,29 @@ Public Class FamilyScreenTests
             Assert.Contains("action=""/Reports/" & parts(1) & """", page)
             Assert.Contains("name=""FamilyID"" type=""hidden"" value=""" & id & """", page)
         Next
+        ' The 9600 application opened on the family's page links its queue page.
+        Dim application = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Family/Show/" & id), "/Family/MELRATIA9600/")
+        Assert.Contains("action=""/Reports/MELRATIA9600Report/DisplayReport""", Site.GetPage(Link(application, "/Family/MELRATIA9600Queue/" & id)))
         Dim employer = "Employer" & TestData.UniqueText()
         Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('" & employer & "')")
         Assert.Contains("<td>" & employer & "</td>", Site.GetPage("/CaseManagement/Family/SearchEmployer?EmployerName=" & employer))
     End Sub
 
-    ''' <summary>A service need copied from its copy form: the old need stops on the date given, the new one starts with its
-    ''' week schedule line.</summary>
+    ''' <summary>A service need copied from the copy form its page opens: the old need stops on the date given, the new one starts
+    ''' with its week schedule line; the tab lists both by pages.</summary>
     <Fact>
     Public Sub ServiceNeedIsCopiedWithItsNewSchedule()
         Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
         Dim id = AddFamily("Copy" & TestData.UniqueText()).ToString()
         Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Old job")
         Dim old = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
-        Assert.Contains("name=""FamilyNeedID"" type=""hidden"" value=""" & old & """", Site.GetPage("/CaseManagement/FamilyServiceNeed/CopyNeed/" & old & "?parentId=" & id))
-        Site.Post("/CaseManagement/FamilyServiceNeed/CopySchedule", "FamilyID", id, "FamilyNeedID", old, "Employment", "1", "OldStopDate", "06/30/2026", "FamilyNeedStatusID", need,
-                  "FamilyMemberID", "1", "ServiceStartDate", "07/01/2026", "Name", "New job", "EffectiveDate", "07/01/2026", "WeeklyHoursTotalCopy", "20", "Memo", "copied",
-                  "RowCnt", "1", "Hours_1", "4", "StartTime_1", "09:00", "StopTime_1", "13:00", "Monday_1", "true")
+        Dim copy = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & old & "?parentId=" & id), "FamilyServiceNeed/CopyNeed")
+        Assert.Contains("name=""FamilyNeedID"" type=""hidden"" value=""" & old & """", copy)
+        PageCalls.CallForm(Site, copy, "FamilyServiceNeed/CopySchedule", "OldStopDate", "06/30/2026", "FamilyNeedStatusID", need, "FamilyMemberID", "1", "ServiceStartDate", "07/01/2026",
+                           "Name", "New job", "EffectiveDate", "07/01/2026", "WeeklyHoursTotalCopy", "20", "Memo", "copied", "Hours_1", "4", "StartTime_1", "09:00", "StopTime_1", "13:00", "Monday_1", "true")
         Assert.Equal("Old job 2026-06-30|New job 20.0000 4.0000 t", Sql("SELECT string_agg(concat_ws(' ', n.""Name"", n.""StopDate""::date, s.""WeeklyHours"", d.""Hours"", d.""Monday""), '|' ORDER BY n.""FamilyServiceNeedID"")
             FROM ""tblFamilyServiceNeed"" n LEFT JOIN ""tblFamilyServiceNeedSchedule"" s USING (""FamilyServiceNeedID"") LEFT JOIN ""tblFamilyServiceNeedScheduleDetail"" d USING (""FamilyServiceNeedScheduleID"") WHERE n.""FamilyID"" = " & id))
+        Assert.Contains("New job", PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id), "FamilyServiceNeed/NeedListContent"))
     End Sub
 
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
@@ -504,17 +509,35 @@ Public Class FamilyScreenTests
         Assert.Equal("true false", Sql("SELECT string_agg(""ComplianceEntry""::text, ' ' ORDER BY ""FamilyReminderID"") FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
     End Sub
 
+    ''' <summary>J038/J021: a compliance entry reminder added from its form is refused a later save until its compliance tasks are
+    ''' chosen on its page (TaskSelector, saved by UpdateTasks); its page then links its task list and marks a task complete.</summary>
+    <Fact>
+    Public Sub ReminderTasksAreChosenOnItsPageListedAndMarkedComplete()
+        Dim id = AddFamily("Rem" & TestData.UniqueText())
+        Dim spec = Sql("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""AgencyID"", ""Active"") VALUES ('Sam', 'Spec', 1, true) RETURNING ""SpecialistID""").ToString()
+        Dim task = Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('Task " & TestData.UniqueText() & "', true, false, false) RETURNING ""ComplianceTaskID""").ToString()
+        Dim add = Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/Reminders/" & id), "/Reminders/Add"))
+        Dim edit = PageCalls.CallForm(Site, add, "/Reminders/Create", "SpecialistID", spec, "DueDate", "05/01/2026", "Description", "Documents", "ComplianceEntry", "true")
+        Assert.Contains("Please select at least one compliance task.", PageCalls.CallForm(Site, edit, "/Reminders/Update"))
+        PageCalls.CallForm(Site, PageCalls.CallForm(Site, edit, "/Reminders/TaskSelector"), "/Reminders/UpdateTasks", "assigned_tasks", task)
+        Assert.Contains("The reminder was successfully updated!", PageCalls.CallForm(Site, edit, "/Reminders/Update"))
+        Dim page = Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/Reminders/" & id), "/Reminders/Edit"))
+        Assert.Contains("<td>" & task & "</td>", Site.GetPage(Link(page, "/Tasks/List")))
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, page, "/Tasks/MarkComplete", "familyComplianceTaskID", Regex.Match(page, "<option value=""(\d+)"">Task ").Groups(1).Value))
+    End Sub
+
     ''' <summary>J046: an inactive specialist that a family has is flagged by the check the specialist's Add form names;
-    ''' the Specialists tab lists the family's inactive specialists in place.</summary>
+    ''' the Specialists tab lists the family's inactive specialists in place and tells its primary specialist.</summary>
     <Fact>
     Public Sub InactiveSpecialistIsFlaggedAndListedByStatus()
         Dim id = AddFamily("Spec" & TestData.UniqueText())
         Dim spec = Sql("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""AgencyID"", ""Active"") VALUES ('Sam', 'Spec', 1, true) RETURNING ""SpecialistID""").ToString()
-        Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", spec, "PrimarySpecialist", "false")
+        Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", spec, "PrimarySpecialist", "true")
         Sql("UPDATE ""tlkpSpecialist"" SET ""Active"" = false WHERE ""SpecialistID"" = " & spec)
         Dim tab = Site.GetPage("/CaseManagement/Family/Specialists/" & id)
         Assert.Contains("""inactive"":true", PageCalls.CallCheck(Site, Site.GetPage(Link(tab, "FamilySpecialist/Add")), "/FamilySpecialist/Create", "CheckSpecialistStatus", "SpecialistID", spec))
         Assert.Contains(">" & spec & "<", PageCalls.CallForm(Site, tab, "SpecialistList", "SpecialistStatus", "0"))
+        Assert.Contains("""SpecialistID"":" & spec & ",", PageCalls.CallForm(Site, tab, "FamilyPrimarySpecialist"))
     End Sub
 
     ''' <summary>J045: a need's new schedule of an effective date that the need has is flagged by the check its Save names.</summary>
@@ -582,7 +605,7 @@ Public Class FamilyScreenTests
 
         Dim complianceID = CInt(Sql("SELECT ""FamilyComplianceID"" FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = " & id))
         Dim taskID = CInt(Sql("SELECT ""FamilyComplianceTaskID"" FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID))
-        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", Site.Post("/CaseManagement/Family/" & id & "/Reminders/" & complianceID & "/Tasks/MarkComplete?familyComplianceTaskID=" & taskID))
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, Site.GetPage(path & "Edit/" & complianceID), "/Tasks/MarkComplete/" & taskID))
         Assert.Contains("value=""05/15/2026""", Site.Post(path & "Update?ID=" & complianceID, "DueDate", "05/15/2026", "SpecialistID", ""))
         Assert.Contains("(done " & Date.Today.ToShortDateString() & ")", Site.GetPage("/CaseManagement/Family/Compliance/" & id))
 
@@ -613,13 +636,14 @@ Public Class FamilyScreenTests
         Assert.Equal("40.0000 8.0000 True False", Sql("SELECT concat_ws(' ', s.""WeeklyHours"", d.""Hours"", initcap(d.""Monday""::text), initcap(d.""Tuesday""::text)) FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeedScheduleDetail"" d ON d.""FamilyServiceNeedScheduleID"" = s.""FamilyServiceNeedScheduleID"" WHERE s.""FamilyServiceNeedID"" = " & needID))
         Assert.Contains(name, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
         Dim contactID = Sql("SELECT ""FamilyServiceNeedContactsID"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID).ToString()
-        ' The need's form offers each contact's change and deletion.
+        ' The need's form offers each contact's change, details and deletion.
         Dim edit = Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id)
         Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/UpdateDetail""", edit)
         Assert.Contains("action=""/CaseManagement/FamilyServiceNeedContacts/DeleteDetail/" & contactID & """", edit)
-        Site.Post("/CaseManagement/FamilyServiceNeedContacts/UpdateDetail", "id", contactID, "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
+        PageCalls.CallForm(Site, edit, "FamilyServiceNeedContacts/UpdateDetail", "ContactName", "Boss Bill", "ContactTypeID", "1", "PhoneNumber", "5559990000", "Extension", "12")
         Assert.Equal("Boss Bill 12", Sql("SELECT ""ContactName"" || ' ' || ""Extension"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedContactsID"" = " & contactID))
-        Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyServiceNeedContacts/DeleteDetail?id=" & contactID))
+        Assert.Contains("""result"":1", PageCalls.CallButton(Site, edit, "FamilyServiceNeedContacts/UpdateDetail", "FamilyServiceNeed/ContactDetails"))
+        Assert.Contains("""result"":true", PageCalls.CallForm(Site, edit, "FamilyServiceNeedContacts/DeleteDetail/" & contactID))
         ' A contact made on the contacts' own form lands under its need.
         Site.Post("/CaseManagement/FamilyServiceNeedContacts/Create?parentId=" & needID, "FamilyServiceNeedID", needID.ToString(), "CommTypeID", "1", "ContactName", "Boss Ann", "PhoneNumber", "5554443333", "Extension", "")
         Assert.Equal("Boss Ann", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
@@ -694,7 +718,9 @@ Public Class FamilyScreenTests
         Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
         Dim screen = "/CaseManagement/FamilyServiceNeedSchedule/"
         Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(screen & "AddSchedule?parentId=" & needID))
-        Assert.Contains("name=""FamilyID"" value=""" & id & """", Site.GetPage(Link(Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id), "AddSchedule")))
+        Dim needPage = Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & needID & "?parentId=" & id)
+        Assert.Contains("name=""FamilyID"" value=""" & id & """", Site.GetPage(Link(needPage, "AddSchedule")))
+        Assert.Contains("name=""NeedID"" value=""" & needID & """", Site.GetPage(Link(needPage, "AddNewNeedSchedule")))
         Assert.Contains("name=""Tue2""", Site.GetPage(screen & "WeekDaysPopup?WeeklySchedule=20&Counter=2"))
         Assert.Contains("name=\u0027Memo\u0027 value=\u0027term\u0027", Site.Post(screen & "CloneScheduleContent", "Memo", "term"))
         Site.Post(screen & "CreateSchedule", "NeedID", needID, "NeedScheduleID", "0", "FamilyID", id.ToString(), "EffectiveDate", "02/01/2026", "WeeklyHoursTotal", "20", "Memo", "term",
@@ -816,23 +842,28 @@ Public Class FamilyScreenTests
         Assert.Equal(provider & " True 2026-01-01 4.0000 2,4", Sql("SELECT concat_ws(' ', s.""ProviderID"", initcap(s.""PrimaryProvider""::text), s.""StartDate""::date, d.""Hours"", (SELECT string_agg(""DayID""::text, ',' ORDER BY ""DayID"") FROM ""tlnkScheduleDetailDay"" WHERE ""ScheduleDetailID"" = d.""ScheduleDetailID"")) FROM ""tblSchedule"" s JOIN ""tblScheduleDetail"" d USING (""ScheduleID"") JOIN ""tblChild"" c USING (""ChildID"") WHERE c.""FamilyID"" = " & id & " AND s.""ScheduleUniqueID"" = 'S" & code & "'"))
     End Sub
 
-    ''' <summary>The case notes search lists the notes holding every term of its query; a note copied into a provider's log,
-    ''' and a provider log note copied back into the family's notes.</summary>
+    ''' <summary>The case notes tab's search lists the notes holding every term of its query; a note marked read and copied into
+    ''' a provider's log from the tab, and a provider log note copied back into the family's notes.</summary>
     <Fact>
     Public Sub CaseNotesAreSearchedAndCopiedToAndFromAProviderLog()
         Dim id = AddFamily("Note" & TestData.UniqueText())
         Dim note = CInt(Sql("INSERT INTO ""tlnkFamilyNotes"" (""FamilyID"", ""NotesDate"", ""Notes"", ""FamilyNoteTypeID"", ""Viewed"") SELECT " & id & ", '2026-01-02', 'called about pay stubs', ""FamilyNoteTypeID"", false FROM ""tlkpFamilyNoteType"" WHERE ""FamilyNoteTypeCode"" = '01' LIMIT 1 RETURNING ""FamilyNotesID"""))
-        Dim search = "/CaseManagement/FamilyCaseNote/ListContentBySearchQuery?parentId=" & id & "&query="
-        Assert.Contains("called about pay stubs", Site.GetPage(search & "PAY,stubs"))
-        Assert.DoesNotContain("called about pay stubs", Site.GetPage(search & "stubs,visit"))
+        Dim tab = Site.GetPage("/CaseManagement/Family/CaseNotes/" & id)
+        Assert.Contains("called about pay stubs", PageCalls.CallForm(Site, tab, "CaseNotes/ListBySearchQuery", "query", "PAY stubs"))
+        Assert.DoesNotContain("called about pay stubs", PageCalls.CallForm(Site, tab, "CaseNotes/ListBySearchQuery", "query", "visit"))
+        PageCalls.CallButton(Site, tab, "CaseNotes/CopyCriteria", "viewed=True", "Id", note.ToString())
+        Assert.Equal(True, Sql("SELECT ""Viewed"" FROM ""tlnkFamilyNotes"" WHERE ""FamilyNotesID"" = " & note))
 
         Dim provider = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
-        Dim copied = Regex.Match(Site.GetPage("/CaseManagement/FamilyCaseNote/CopyToProviderLogNotes?ID=" & note & "&ProviderID=" & provider & "&LogDate=01/05/2026&LogNotes=copied"), """result"":(\d+)").Groups(1).Value
+        Dim copy = PageCalls.CallForm(Site, tab, "CaseNotes/CopyCriteria", "Id", note.ToString())
+        Dim copied = Regex.Match(PageCalls.CallForm(Site, copy, "CopyToProviderLogNotes", "ProviderID", provider.ToString(), "LogDate", "01/05/2026", "LogNotes", "copied"), """result"":(\d+)").Groups(1).Value
         Assert.Equal("2026-01-05 copied", Sql("SELECT ""LogDate""::date || ' ' || ""LogNotes"" FROM ""tlnkProviderLog"" WHERE ""ProviderLogID"" = " & copied & " AND ""ProviderID"" = " & provider))
         Site.Post("/CaseManagement/Provider/" & provider & "/LogNotes/CopyToFamilyNotes?ID=" & copied & "&FamilyID=" & id & "&LogDate=01/06/2026&LogNotes=from provider")
-        Assert.Contains("from provider", Site.GetPage(search & "provider,"))
+        Assert.Contains("from provider", PageCalls.CallForm(Site, tab, "CaseNotes/ListBySearchQuery", "query", "provider"))
         Dim message = "Please call " & TestData.UniqueText()
-        Assert.Contains("name=""SendMessage""", Site.GetPage("/CaseManagement/FamilyCaseNote/Add?parentId=" & id))
+        Dim add = Site.GetPage(Link(tab, "/CaseNotes/Add"))
+        Assert.Contains("name=""SendMessage""", add)
+        Assert.Contains("""messageContacts"":{}", PageCalls.CallFill(Site, add, "RequeryFamilyCommunication"))
         Site.Post("/CaseManagement/FamilyCaseNote/Create?parentId=" & id, "FamilyID", id.ToString(), "NotesDate", "01/07/2026", "Notes", message, "SendMessage", "true")
         Assert.Equal(message, Sql("SELECT ""Message"" FROM ""tblSMSSend"" WHERE ""ObjectTypeID"" = 0 AND ""ObjectID"" = " & id))
     End Sub
@@ -893,6 +924,10 @@ Public Class FamilyScreenTests
         Dim feeDate = ChildProviderData.Joined(Site.GetPage(path & "Add?familyID=" & id), "RecalculateFamilyFeeEffectiveDate")
         Assert.Contains("""newFamilyFeeEffectiveDate"":", Site.GetPage(feeDate & "?IncomeEffectiveDate=01/01/2026"))
         Site.Post(path & "Create", form)
+        ' The form checks the family's other records for its dates before it saves.
+        Dim add = Site.GetPage(path & "Add?familyID=" & id)
+        Assert.Contains("""duplicateResult"":1", PageCalls.CallCheck(Site, add, "IncomeFee/Create", "ValidateEffectiveDates", "IncomeAssessment", "0", "EffectiveDate", "01/01/2026", "FamilyFeeEffectiveDate", "03/01/2026", "FoodProgramCertDate", "03/01/2026"))
+        Assert.Contains("""duplicateResult"":0", PageCalls.CallCheck(Site, add, "IncomeFee/Create", "ValidateEffectiveDates", "IncomeAssessment", "0", "EffectiveDate", "02/01/2026", "FamilyFeeEffectiveDate", "03/01/2026", "FoodProgramCertDate", "03/01/2026"))
         Dim record = CInt(Sql("SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & id))
         Dim source = Sql("INSERT INTO ""tlkpIncomeSource"" (""IncomeSource"", ""ApplyToSubsidy"", ""ApplyToFoodProgram"") VALUES ('Test wages', true, true) RETURNING ""IncomeSourceID""").ToString()
         Sql("INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") VALUES (" & record & ", " & source & ", 2500)")
@@ -912,7 +947,7 @@ Public Class FamilyScreenTests
         Dim record = AddIncomeRecord(id, "2026-01-01", 100)
         Dim screen = "/CaseManagement/IncomeFee/" & record & "/Income/"
         Assert.Contains("name=""FamilyIncomeFeeHistoryID"" type=""text"" value=""" & record & """", Site.GetPage(screen & "Add"))
-        Assert.Equal("Ann " & lastName, Site.GetPage(screen & "ReturnFamilyMemberName?familyMemberID=1"))
+        Assert.Equal("Ann " & lastName, PageCalls.CallFill(Site, Site.GetPage(screen & "Add"), "ReturnFamilyMemberName", "FamilyMemberID", "1"))
         Dim source = Sql("SELECT ""IncomeSourceID"" FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" = " & record).ToString()
         Site.Post(screen & "Create", "FamilyIncomeFeeHistoryID", record.ToString(), "IncomeSourceID", source, "FamilyMemberID", "1", "FamilyMemberName", "Ann", "IncomeAmount", "2600",
                   "IncomeCalculationMethod", "1", "IncomeDescription", "Wages", "CalcTotalAmount1", "2000", "CalcWeeklyHrs1", "40", "CalcTotalAmount2", "600", "IncomeDescription2", "Tips")
@@ -970,6 +1005,33 @@ Public Class FamilyScreenTests
     Private Shared Function FormAction(page As String, part As String) As String
         Return Net.WebUtility.HtmlDecode(Regex.Match(page, "<form [^>]*action=""([^""]*" & Regex.Escape(part) & "[^""]*)""").Groups(1).Value)
     End Function
+
+    ''' <summary>J022: the contacts tab tells whether the family has a cell phone contact (contact type code 06).</summary>
+    <Fact>
+    Public Sub ContactsTabTellsWhetherTheFamilyHasACellPhoneContact()
+        Dim id = AddFamily("Cell" & TestData.UniqueText())
+        Dim tab = Site.GetPage("/CaseManagement/Family/Contact/" & id)
+        Assert.Contains("""result"":false", PageCalls.CallForm(Site, tab, "FamilyContact/CellPhoneContacts"))
+        Dim cell = Sql("INSERT INTO ""tlkpCommunicationType"" (""CommType"", ""CommTypeCode"") VALUES ('Cell phone', '06') RETURNING ""CommTypeID""").ToString()
+        Site.Post("/CaseManagement/FamilyContact/Create?parentId=" & id, "FamilyID", id.ToString(), "ParentTypeID", "1", "ContactTypeID", cell, "Detail", "(555) 123-4567")
+        Assert.Contains("""result"":true", PageCalls.CallForm(Site, tab, "FamilyContact/CellPhoneContacts"))
+    End Sub
+
+    ''' <summary>J027/J040: the need status tab adds an employment and a school for a need status of the secondary parent: each
+    ''' saved under the need status, for that parent, from the given start date.</summary>
+    <Fact>
+    Public Sub EmploymentAndSchoolAreAddedForANeedStatus()
+        Dim id = AddFamily("Need" & TestData.UniqueText())
+        Dim status = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Working', 'W', false) RETURNING ""NeedStatusID""").ToString()
+        Site.Post("/CaseManagement/Family/" & id & "/NeedStatus/Create", "FamilyID", id.ToString(), "StatusStartDate", "01/01/2026", "FamilyMemberID", "2", "NeedStatusID", status)
+        Dim needStatus = Sql("SELECT ""FamilyNeedStatusID"" FROM ""tlnkFamilyNeedStatus"" WHERE ""FamilyID"" = " & id).ToString()
+        Dim tab = Site.GetPage("/CaseManagement/Family/NeedStatus/" & id)
+        PageCalls.CallForm(Site, PageCalls.CallForm(Site, tab, "FamilyEmployment/AddEmployment", "StartDate", "02/01/2026"), "FamilyEmployment/Create", "CompanyName", "Acme")
+        PageCalls.CallForm(Site, PageCalls.CallButton(Site, tab, "FamilyEmployment/AddEmployment", "FamilySchool/AddSchool", "StartDate", "02/01/2026"), "FamilySchool/Create", "Name", "College")
+        For Each table In {"tblFamilyEmployment", "tblFamilySchool"}
+            Assert.Equal(needStatus & " 0 2026-02-01", Sql("SELECT concat_ws(' ', ""FamilyNeedStatusID"", ""ParentTypeID"", ""StartDate""::date) FROM """ & table & """ WHERE ""FamilyID"" = " & id))
+        Next
+    End Sub
 
     ''' <summary>A case note and a reminder changed through the Edit link of their tab and the form it opens; a contact's
     ''' Edit form shows its parent chosen from the family's parents.</summary>
