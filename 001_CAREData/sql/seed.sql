@@ -537,6 +537,10 @@ INSERT INTO "tlkpDocumentCategory" ("DocumentCategory", "DocumentCategoryCode")
 -- WaivedDelinquentFee); its own form, so not listed on the payment entry.
 INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
     SELECT 'Waived Fee', 'WF', false WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" WHERE "PaymentTypeCode" = 'WF');
+-- The payment type that family fee lines take by its code 05 (FamilyFeeEntry, FamilyFeeQueue, FamilyFeeHistory and
+-- FamilyFeeAdjustment repositories); a family's fee, so not listed on the provider payment entry.
+INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
+    SELECT 'Family Fee', '05', false WHERE NOT EXISTS (SELECT 1 FROM "tlkpPaymentType" WHERE "PaymentTypeCode" = '05');
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');

@@ -228,6 +228,17 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains($"{{""id"":{d.ChildID},""name"":""", Site.GetPage(Fill(newLine, "GetFamilyChildren") & "?familyID=" & d.FamilyID))
     End Sub
 
+    ''' <summary>J082: a line entered on the new fee entry form is stored with the payment type the entry names by its code, 05.</summary>
+    <Fact>
+    Public Sub J082_ANewFeeLineIsStoredWithTheFamilyFeePaymentType()
+        Dim d As New AttendanceFeeData
+        Dim newLine = Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeEntry"), "href=""([^""]*)"">New fee entry<").Groups(1).Value)
+        Dim careTime = AttendanceFeeData.Scalar("SELECT min(""CareTimeID"") FROM ""tlkpCareTime""").ToString()
+        Assert.Contains("Line ", PageCalls.CallForm(Site, newLine, "/Create", "familyID", d.FamilyID.ToString(), "ChildID", d.ChildID.ToString(), "ProgramID", d.ProgramID.ToString(),
+            "ProviderID", d.ProviderID.ToString(), "StartDate", "03/01/2025", "StopDate", "03/31/2025", "CareTimeID", careTime, "RateTypeID", "2", "Rate", "4", "Units", "21", "Total", "84"))
+        Assert.Equal("05", AttendanceFeeData.Scalar("SELECT t.""PaymentTypeCode"" FROM ""tblFamilyFeeResult"" r JOIN ""tlkpPaymentType"" t ON t.""PaymentTypeID"" = r.""PaymentTypeID"" WHERE r.""FamilyID"" = @p0", d.FamilyID))
+    End Sub
+
     <Fact>
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData

@@ -285,6 +285,21 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<h2>Schedule " & scheduleID & ":", PageCalls.CallForm(Site, enrollment, "SaveAllDetail"))
     End Sub
 
+    ''' <summary>J071: a provider given an inactive provider status is flagged in those dates by the check the schedule's
+    ''' Add form names, with its message (the form shows it); a provider without one is not.</summary>
+    <Fact>
+    Public Sub ScheduleWithAProviderInAnInactiveStatusIsFlagged()
+        Dim statusID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpProviderStatus"" (""ProviderStatus"", ""ProviderStatusRedFlag"", ""ProviderStatusInactive"") VALUES ('Closed', false, true) RETURNING ""ProviderStatusID""")
+        Dim inactive = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim active = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/" & inactive & "/Status/Add"), "/Status/Create", "StatusID", statusID.ToString(), "StatusStartDate", "01/01/2027")
+        Dim add = Site.GetPage("/CaseManagement/Schedule/Add/" & ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()))
+        Assert.Contains("""says"":""invalidPvMsg""", add)
+        Dim check = Function(providerID As Integer) PageCalls.CallCheck(Site, add, "/Schedule/Create", "ValidateInactiveProvider", "ProviderID", providerID.ToString(), "StartDate", "02/01/2027", "StopDate", "06/30/2027")
+        Assert.Contains("""invalidPvMsg"":""The provider has an inactive status as of 1/1/2027", check(inactive))
+        Assert.Contains("""invalidPvMsg"":""""", check(active))
+    End Sub
+
     ''' <summary>
     ''' J072 and the rules its rows rest on: a weekly row added to the schedule's working copy is saved; its rate is
     ''' checked against the regional market rate (RMR) and its days against the provider's hours.

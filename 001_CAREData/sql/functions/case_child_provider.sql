@@ -306,8 +306,8 @@ LANGUAGE sql STABLE AS $$
                OR (p."ServiceStopDate" IS NOT NULL AND coalesce("criStopDate", 'infinity') > p."ServiceStopDate") AS noservice,
                p."Denied" AND (p."DenialDate" IS NULL OR p."DenialDate" <= coalesce("criStopDate", 'infinity')) AS denied
         FROM "tblProvider" p
-        LEFT JOIN LATERAL (SELECT ps.* FROM "tlnkProviderStatus" ps JOIN "tlkpStatus" s ON s."StatusID" = ps."StatusID"
-                           WHERE ps."ProviderID" = p."ProviderID" AND s."StatusInactive"
+        LEFT JOIN LATERAL (SELECT ps.* FROM "tlnkProviderStatus" ps JOIN "tlkpProviderStatus" s ON s."ProviderStatusID" = ps."StatusID"
+                           WHERE ps."ProviderID" = p."ProviderID" AND s."ProviderStatusInactive"
                              AND coalesce(ps."StatusStartDate", '-infinity') <= coalesce("criStopDate", 'infinity')
                              AND coalesce(ps."StatusStopDate", 'infinity') >= coalesce("criStartDate", '-infinity')
                            ORDER BY ps."StatusStartDate" DESC NULLS LAST LIMIT 1) st ON true

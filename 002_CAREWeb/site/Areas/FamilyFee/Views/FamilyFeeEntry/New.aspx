@@ -5,7 +5,7 @@
     <form method="post" action="<%= Url.Action("Create") %>">
         <label>Family ID <input name="familyID" id="FamilyID_subform" /></label>
         <label>Child <select name="ChildID" id="ChildID_subform" data-fill="<%= Url.Action("GetFamilyChildren") %>" data-get data-key="children" data-on="familyID"><option value=""></option></select></label>
-        <% For Each f In {"ProgramID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
+        <% For Each f In {"ProgramID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
         <label><%= f %> <input name="<%= f %>" id="<%= f %>_subform" /></label>
         <% Next %>
         <input type="submit" value="Add" />

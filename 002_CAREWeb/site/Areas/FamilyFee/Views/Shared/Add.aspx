@@ -5,7 +5,7 @@
     <%-- Create binds the line's own property names (TryUpdateModel), for the family given. --%>
     <form method="post" action="<%= Url.Action("Create") %>">
         <input type="hidden" name="familyID" value="<%= If(ViewData("FamilyID"), Model.FamilyID) %>" />
-        <% For Each f In {"ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate", "PaymentTypeID", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
+        <% For Each f In {"ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
         <label><%= f %> <input name="<%= f %>" value="<%= Request(f) %>" /></label>
         <% Next %>
         <input type="submit" value="Add" />
