@@ -65,6 +65,16 @@ Public Class ReportsATests
         Assert.DoesNotContain("Payee " & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"MinimumPayment", "5000"}).ToArray()))
     End Sub
 
+    ''' <summary>J091/J092: the forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none.</summary>
+    <Fact>
+    Public Sub J091_J092_TheFormsAsTheyComePrintAndExport()
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "MinimumPayment", "", "StartDate", "", "StopDate", "", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
+        AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T)
+        AssertPdf(Report("/Reports/_1099NECReport/DisplayReport", criteria), "Payee " & T)
+        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099MISCReport/Export", criteria))
+        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099NECReport/Export", criteria))
+    End Sub
+
     <Fact>
     Public Sub ScheduleMaxHoursCountOnlyTheRowsOfTheirPaymentType()
         ' The schedule's working copy has a 12-hour day of its payment type: over a 10-hour day for that type, not for another.

@@ -252,6 +252,13 @@ Public Class ReportsCTests
         Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
         Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
     End Sub
+    ''' <summary>J176: a family that no eligibility band matches (off cash aid, its food program eligibility waived) prints on the standard layout.</summary>
+    <Fact>
+    Public Sub J176_AFamilyNoBandMatchesIsPrintedOnTheStandardLayout()
+        Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam & "; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""WaiveFoodProgramEligibility"" = true WHERE ""FamilyID"" = " & Fam)
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3",
+                         "AgencyOwnedCenter", "1", "SortBy", "1", "ReportFormat", "1"), "Kim Kid" & T, "3/1/2026 - 3/31/2026")
+    End Sub
     <Fact>
     Public Sub J153_FeeProjectionProcessAndReport()
         Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}

@@ -70,6 +70,28 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(spec, 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = spec))
 $$;
 
+-- Each day's attendance of a child (every one when 0) at a provider (every one when 0) in [s, e], working
+-- (tblAttendance) and submitted (tblAttendanceHistory) alike, as rptaAttendanceDays reads them: one row per child,
+-- provider and day (the one with more hours), with its first time in and last time out.
+CREATE OR REPLACE FUNCTION "rptaAttendance"(s timestamp, e timestamp, child double precision DEFAULT 0, prov double precision DEFAULT 0)
+RETURNS TABLE ("ChildID" integer, "ProviderID" integer, "ClassroomID" integer, "AttendanceDate" timestamp, "TotalHours" numeric,
+               "TimeIn" timestamp, "TimeOut" timestamp)
+LANGUAGE sql STABLE AS $$
+    SELECT DISTINCT ON (a."ChildID", a."ProviderID", a."AttendanceDate"::date) a.* FROM (
+        SELECT a."ChildID", a."ProviderID", a."ClassroomID", a."AttendanceDate", a."TotalHours",
+               (SELECT min(x."TimeIn") FROM "tblAttendanceDetail" x WHERE x."AttendanceID" = a."AttendanceID"),
+               (SELECT max(x."TimeOut") FROM "tblAttendanceDetail" x WHERE x."AttendanceID" = a."AttendanceID")
+        FROM "tblAttendance" a
+        WHERE a."AttendanceDate" BETWEEN s AND e AND (coalesce(child, 0) = 0 OR a."ChildID" = child) AND (coalesce(prov, 0) = 0 OR a."ProviderID" = prov)
+        UNION ALL
+        SELECT a."ChildID", a."ProviderID", a."ClassroomID", a."AttendanceDate", a."TotalHours",
+               (SELECT min(x."TimeIn") FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID"),
+               (SELECT max(x."TimeOut") FROM "tblAttendanceHistoryDetail" x WHERE x."AttendanceHistoryID" = a."AttendanceHistoryID")
+        FROM "tblAttendanceHistory" a
+        WHERE a."AttendanceDate" BETWEEN s AND e AND (coalesce(child, 0) = 0 OR a."ChildID" = child) AND (coalesce(prov, 0) = 0 OR a."ProviderID" = prov)) a
+    ORDER BY a."ChildID", a."ProviderID", a."AttendanceDate"::date, a."TotalHours" DESC NULLS LAST
+$$;
+
 -- The same days with the program criteria applied and the day's CDE category: full time plus 10.5 hours or more,
 -- full time 6.5 to 10.5, three-quarter time 4 to 6.5, half time under 4 (attended days only).
 CREATE OR REPLACE FUNCTION "rptaAttendanceDaysCDE"(s timestamp, e timestamp, div double precision, spec double precision,
@@ -326,7 +348,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- ACF-700: families and children served (paid for) in the period by setting (provider type code C center, F family
--- home, G group home, H child's home; relative or not), with average monthly hours per child.
+-- home, G group home, H child's home; relative or not), with average monthly hours per child (working and submitted
+-- attendance).
 CREATE OR REPLACE FUNCTION "srptACF700"("DivisionID" integer DEFAULT 0, "StartDate" timestamp DEFAULT NULL, "StopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCityStateZip" text, "Contact" text, "Phone" text, "Extension" text,
                "Description" text, "FamilyCount" bigint, "AvgChildCount" numeric,
@@ -339,8 +362,7 @@ RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCityStateZip" text, "C
                "CenterAvgHours" numeric, "FamilyHomeAvgHours" numeric, "GroupHomeAvgHours" numeric, "ChildHomeAvgHours" numeric)
 LANGUAGE sql STABLE AS $$
     WITH l AS (SELECT x."FamilyID", x."ChildID", x."Total", upper(coalesce(t."ProviderTypeCode", '')) code, p."Relative" rel,
-                      (SELECT sum(a."TotalHours") FROM "tblAttendance" a WHERE a."ChildID" = x."ChildID" AND a."ProviderID" = x."ProviderID"
-                         AND a."AttendanceDate" BETWEEN x."StartDate" AND x."StopDate") hrs
+                      (SELECT sum(a."TotalHours") FROM "rptaAttendance"(x."StartDate", x."StopDate", x."ChildID", x."ProviderID") a) hrs
                FROM "rptaPayments"(1) x JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
                LEFT JOIN "tlkpProviderType" t ON t."ProviderTypeID" = p."ProviderTypeID"
                WHERE NOT x."Void" AND x."StartDate" <= "srptACF700"."StopDate" AND x."StopDate" >= "srptACF700"."StartDate"

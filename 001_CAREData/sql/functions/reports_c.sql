@@ -594,7 +594,7 @@ $$;
 -- Food program eligibility for the month: each child scheduled then in a classroom (not excluded from the food
 -- program), with the family's food program size and income from its latest income record by the month's end and
 -- the eligibility band (tlkpFoodProgramEligibility in force then) they fall in: Free, Reduced or Base by the status
--- code F/R/B; families on cash aid and foster children are categorically free. Races as 1/0 from the child's races.
+-- code F/R/B (the status empty where no band matches); families on cash aid and foster children are categorically free. Races as 1/0 from the child's races.
 -- ChildCareCenter 1 keeps agency-owned centers; SortBy 1 sorts by child name within the classroom, else by child ID.
 CREATE OR REPLACE FUNCTION "srptFoodProgramEligibility"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -620,7 +620,7 @@ LANGUAGE sql STABLE AS $$
     e AS (
         SELECT k.*, h."FoodProgramCertDate" cert,
                CASE WHEN k."OnAid" OR k.foster THEN 'F' ELSE trim(st."FoodProgramEligibilityStatusCode") END code,
-               CASE WHEN k."OnAid" OR k.foster THEN 'Free' ELSE st."FoodProgramEligibilityStatus" END status
+               CASE WHEN k."OnAid" OR k.foster THEN 'Free' ELSE coalesce(st."FoodProgramEligibilityStatus", '') END status
         FROM k
         LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = k."FamilyID" AND h."EffectiveDate" <= "criStopDate"
                            ORDER BY h."EffectiveDate" DESC LIMIT 1) h ON true

@@ -61,8 +61,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1, 3
 $$;
 
--- Monthly attendance billing: each attendance of the dates (time in and out of its details), with the child's
--- days and hours in the month.
+-- Monthly attendance billing: each attendance of the dates, working or submitted (reports_a's rptaAttendance: time
+-- in and out of its details), with the child's days and hours in the month.
 CREATE OR REPLACE FUNCTION "srptMonthlyAttendanceBilling"("criDivisionID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
     "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 2,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
@@ -70,20 +70,17 @@ RETURNS TABLE ("CalendarDay" integer, "TimeIn" text, "TimeOut" text, "TotalDaily
                "MonthOf" text, "ChildName" text, "TotalDays" bigint, "TotalMonthlyHours" numeric, "ClassroomID" integer,
                "YearPart" integer, "MonthPart" integer)
 LANGUAGE sql STABLE AS $$
-    SELECT extract(day FROM a."AttendanceDate")::int,
-           (SELECT to_char(min(d."TimeIn"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
-           (SELECT to_char(max(d."TimeOut"), 'HH12:MI AM') FROM "tblAttendanceDetail" d WHERE d."AttendanceID" = a."AttendanceID"),
+    SELECT extract(day FROM a."AttendanceDate")::int, to_char(a."TimeIn", 'HH12:MI AM'), to_char(a."TimeOut", 'HH12:MI AM'),
            a."TotalHours", a."ChildID", cl."ClassName", trim(to_char(a."AttendanceDate", 'Month')) || ' ' || extract(year FROM a."AttendanceDate"),
            c."LastName" || ', ' || c."FirstName",
            count(*) OVER m, sum(a."TotalHours") OVER m, a."ClassroomID",
            extract(year FROM a."AttendanceDate")::int, extract(month FROM a."AttendanceDate")::int
-    FROM "tblAttendance" a
+    FROM "rptaAttendance"("criStartDate", "criStopDate", "criChildID", "criProviderID") a
     JOIN "tblChild" c ON c."ChildID" = a."ChildID"
     JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
     JOIN "tblProvider" p ON p."ProviderID" = a."ProviderID"
     LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = a."ClassroomID"
-    WHERE a."AttendanceDate" BETWEEN "criStartDate" AND "criStopDate"
-      AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
+    WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
       AND (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID")
       AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
       AND (coalesce("criClassroomID", 0) = 0 OR a."ClassroomID" = "criClassroomID")
@@ -605,7 +602,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Meal checklist: each child scheduled in the month with its classroom and food program eligibility, and for each of
--- the month's weekdays (as in the header) X when the child attended, A when scheduled and absent.
+-- the month's weekdays (as in the header) X when the child attended (working or submitted attendance with hours and no
+-- absence recorded, as reports_a's rptaAttendanceDays reads a day), A when scheduled and absent.
 CREATE OR REPLACE FUNCTION "srptMealChecklist"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criSpecialistID" double precision DEFAULT 0)
@@ -617,8 +615,10 @@ RETURNS TABLE ("ProviderID" integer, "ProviderName" text, "ClassroomID" integer,
 LANGUAGE sql STABLE AS $$
     WITH k AS (
         SELECT x.*, c."LastName", c."FirstName", e."FoodProgramEligibilityStatus", e."FoodProgramEligibilityStatusCode",
-               (SELECT array_agg(CASE WHEN EXISTS (SELECT 1 FROM "tblAttendance" a WHERE a."ChildID" = x."ChildID" AND a."ProviderID" = x."ProviderID"
-                                                   AND a."AttendanceDate"::date = g::date) THEN 'X'
+               (SELECT array_agg(CASE WHEN EXISTS (SELECT 1 FROM "rptaAttendance"(g, g + interval '1 day' - interval '1 microsecond', x."ChildID", x."ProviderID") a
+                                                   WHERE a."TotalHours" > 0)
+                                           AND NOT EXISTS (SELECT 1 FROM "tblChildAbsence" ca WHERE ca."ChildID" = x."ChildID"
+                                                           AND g::date BETWEEN ca."AbsenceStartDate"::date AND coalesce(ca."AbsenceStopDate", ca."AbsenceStartDate")::date) THEN 'X'
                                       WHEN g BETWEEN x."StartDate" AND coalesce(x."StopDate", g) THEN 'A' ELSE '' END ORDER BY g)
                 FROM generate_series("criStartDate", "criStopDate", interval '1 day') g WHERE extract(isodow FROM g) < 6) d
         FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x

@@ -389,7 +389,8 @@ SELECT NULL::text AS "ProgramName",
 LIMIT 0;
 
 -- J240: the provider payments (current or archived) of the fiscal year, up to the report date, within the criteria, with
--- their totals by provider, family and child (a child's total in its service month for the child-month grouping).
+-- their totals by provider, family and child (a child's total in its service month for the child-month grouping); the
+-- report date, where none is given, is today's.
 CREATE OR REPLACE FUNCTION "rpteVoucherHistory"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -439,7 +440,7 @@ LANGUAGE sql STABLE AS $$
     SELECT r."ProgramName", r."LedgerDate", r."PaymentType", r."RateType", r."CareTime", r."CareTimeID", r."Rate", r."Units", r."Total", r."FamilyID", r."ChildID",
            r."StartDate", r."StopDate", r.child,
            sum(r."Total") OVER (PARTITION BY r."ChildID", CASE WHEN "criGrouping" = 5 THEN date_trunc('month', r."StartDate") END),
-           "criReportDate", sum(r."Total") OVER (PARTITION BY r."ProviderID"), sum(r."Total") OVER (PARTITION BY r."FamilyID"),
+           coalesce("criReportDate", current_date), sum(r."Total") OVER (PARTITION BY r."ProviderID"), sum(r."Total") OVER (PARTITION BY r."FamilyID"),
            r."ProviderID", r."ProviderName", r."ProviderType", r."TaxID", r."ProviderAPID",
            (SELECT count(DISTINCT x."ChildID") FROM r x WHERE x."ProviderID" = r."ProviderID"), r."VoucherID", r."CheckNumber", r.payee,
            CASE WHEN r."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, r."BatchID", (SELECT min(x."LedgerDate") FROM r x WHERE x."BatchID" = r."BatchID"),

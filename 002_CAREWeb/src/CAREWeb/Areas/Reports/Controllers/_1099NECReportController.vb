@@ -75,7 +75,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim prmProviderTypeID As New SqlParameter("@criProviderTypeID", DefaultIfEmpty(FixDataType(form("ProviderTypeID"), SqlDbType.Int), 0))
             Dim prmExcludeGarnishments As New SqlParameter("@criExcludeGarnishments", GetCheckboxValue(form("ExcludeGarnishments")))
             Dim prmClassificationID As New SqlParameter("@criClassificationID", DefaultIfEmpty(FixDataType(form("ClassificationID"), SqlDbType.Int), 0))
-            Dim prmMinPaymentAmount As New SqlParameter("@criMinPaymentAmount", FixDataType(form("MinimumPayment"), SqlDbType.Money))
+            Dim prmMinPaymentAmount As New SqlParameter("@criMinPaymentAmount", DefaultIfEmpty(FixDataType(form("MinimumPayment"), SqlDbType.Money), DBNull.Value))
             Dim prmStartDate As New SqlParameter("@criStartDate", DefaultIfEmpty(FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value))
             Dim prmStopDate As New SqlParameter("@criStopDate", DefaultIfEmpty(FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value))
             ' The form field PaymentSource fills @criReportFormat, with 1 when it is blank.
@@ -133,9 +133,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim prmProviderTypeID As New SqlParameter("@criProviderTypeID", DefaultIfEmpty(FixDataType(form("ProviderTypeID"), SqlDbType.Int), 0))
             Dim prmExcludeGarnishments As New SqlParameter("@criExcludeGarnishments", FixDataType(form("ExcludeGarnishments"), SqlDbType.Bit))
             Dim prmClassificationID As New SqlParameter("@criClassificationID", DefaultIfEmpty(FixDataType(form("ClassificationID"), SqlDbType.Int), 0))
-            Dim prmMinPaymentAmount As New SqlParameter("@criMinPaymentAmount", FixDataType(form("MinimumPayment"), SqlDbType.Money))
-            Dim prmStartDate As New SqlParameter("@criStartDate", FixDataType(form("StartDate"), SqlDbType.Date))
-            Dim prmStopDate As New SqlParameter("@criStopDate", FixDataType(form("StopDate"), SqlDbType.Date))
+            Dim prmMinPaymentAmount As New SqlParameter("@criMinPaymentAmount", DefaultIfEmpty(FixDataType(form("MinimumPayment"), SqlDbType.Money), DBNull.Value))
+            Dim prmStartDate As New SqlParameter("@criStartDate", DefaultIfEmpty(FixDataType(form("StartDate"), SqlDbType.Date), DBNull.Value))
+            Dim prmStopDate As New SqlParameter("@criStopDate", DefaultIfEmpty(FixDataType(form("StopDate"), SqlDbType.Date), DBNull.Value))
 
             Dim prmReportFormat As New SqlParameter("@criReportFormat", DefaultIfEmpty(FixDataType(form("PaymentSource"), SqlDbType.TinyInt), 1))
             Dim prmDataSource As New SqlParameter("@criDataSource", DefaultIfEmpty(FixDataType(form("DataSource"), SqlDbType.TinyInt), 1))

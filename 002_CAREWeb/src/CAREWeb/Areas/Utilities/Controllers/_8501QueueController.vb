@@ -35,7 +35,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
         End Sub
 
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
-            Dim FamilyContact As MELRATIA9600 = entityRecord
+            Dim FamilyContact As FENVARIO8501Queue = entityRecord
             PropertyList.Add("FamilyID")
 
             If TryUpdateModel(FamilyContact, PropertyList.ToArray, form.ToValueProvider()) Then
