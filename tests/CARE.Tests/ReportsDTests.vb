@@ -92,6 +92,16 @@ Public Class ReportsDTests
         AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
                   "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
     End Sub
+    <Fact>
+    Public Sub J186_J189_SubmittedAttendancePrints()
+        ' February's attendance submitted (moved to the history, as the attendance screen's submit moves it), and the
+        ' family's food program eligibility waived (no band matches): the same days print, the status empty.
+        Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28'); " &
+            "UPDATE ""tblFamilyIncomeFeeHistory"" SET ""WaiveFoodProgramEligibility"" = true WHERE ""FamilyID"" = " & Fam)
+        AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
+                  "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
+        AssertPdf(Report("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch"), "Kid{T}|X|A")
+    End Sub
 
     <Fact>
     Public Sub J192_OutstandingInvoices_OnlyUnpaidMonths()

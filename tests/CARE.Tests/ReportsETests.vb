@@ -80,6 +80,8 @@ Public Class ReportsETests
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=4", "Payee {T}|AP{T}|$1,234.56")>
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=6", "CN{T}|1234.5600")>
     <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=5", "Fam{T}, Pat|Kid{T}, Kim|$1,234.56|99-{T}")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=1", "Provider {T}|Payee {T}|$1,234.56")>
+    <InlineData("VoucherHistoryReport/DisplayReport", "ReportDate=&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=3", "Program {T}|Kid{T}, Kim|$1,234.56")>
     <InlineData("RMRExceptionReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&RMRComparison=1", "Provider {T}|Kim Kid{T}|50.0000|11.2200")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=0", "Provider {T}|Room {T}|Kid{T}, Kim|Pat Fam{T}|Spring")>
     <InlineData("RosterReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1&ReportFormat=1", "Kid{T}, Kim|2 Oak St , Town{T}, CA 95001")>

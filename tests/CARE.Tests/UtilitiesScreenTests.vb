@@ -429,6 +429,14 @@ Public Class UtilitiesScreenTests
         Sql("DELETE FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0 AND ""Image"" = @p1", queueID, png)
     End Sub
 
+    ''' <summary>J339: the 8501 queue's Add form adds a family's row with its effective date.</summary>
+    <Fact>
+    Public Sub The8501QueueAddsARowFromItsForm()
+        Dim familyID = NewFamily(Nothing, 1)
+        PageCalls.CallForm(Site, Site.GetPage("/Utilities/_8501Queue/Add"), "/_8501Queue/Create", "FamilyID", familyID.ToString(), "EffectiveDate", "12/01/2026")
+        Assert.Equal(#12/1/2026#, CDate(Sql("SELECT ""EffectiveDate"" FROM ""tblFENVARIO8501Queue"" WHERE ""FamilyID"" = @p0", familyID)))
+    End Sub
+
     <Fact>
     Public Sub TheDocumentationPagesAndGuidesOpen()
         Assert.Contains("UI helper reference", Site.GetPage("/Documentation/Home"))

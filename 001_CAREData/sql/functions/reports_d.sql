@@ -601,7 +601,8 @@ LANGUAGE sql STABLE AS $$
           FROM generate_series("criStartDate", coalesce("criStopDate", "criStartDate"), interval '1 day') g WHERE extract(isodow FROM g) < 6) x
 $$;
 
--- Meal checklist: each child scheduled in the month with its classroom and food program eligibility, and for each of
+-- Meal checklist: each child scheduled in the month with its classroom and food program eligibility (empty where no
+-- band matches), and for each of
 -- the month's weekdays (as in the header) X when the child attended (working or submitted attendance with hours and no
 -- absence recorded, as reports_a's rptaAttendanceDays reads a day), A when scheduled and absent.
 CREATE OR REPLACE FUNCTION "srptMealChecklist"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -625,7 +626,7 @@ LANGUAGE sql STABLE AS $$
         JOIN "tblChild" c ON c."ChildID" = x."ChildID"
         LEFT JOIN LATERAL "rptdFoodEligibility"(x."FamilyID", "criStartDate") e ON true
         WHERE coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
-    SELECT k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."LastName", k."FirstName", k."FoodProgramEligibilityStatus",
+    SELECT k."ProviderID", k."ProviderName", k."ClassroomID", k."ClassName", k."LastName", k."FirstName", coalesce(k."FoodProgramEligibilityStatus", ''),
            k."FoodProgramEligibilityStatusCode", d[1], d[2], d[3], d[4], d[5], d[6], d[7], d[8], d[9], d[10], d[11], d[12], d[13], d[14], d[15],
            d[16], d[17], d[18], d[19], d[20], d[21], d[22], d[23], d[24], d[25]
     FROM k

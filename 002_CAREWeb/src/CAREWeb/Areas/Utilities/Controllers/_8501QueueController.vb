@@ -37,6 +37,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
             Dim FamilyContact As FENVARIO8501Queue = entityRecord
             PropertyList.Add("FamilyID")
+            PropertyList.Add("EffectiveDate")
 
             If TryUpdateModel(FamilyContact, PropertyList.ToArray, form.ToValueProvider()) Then
                 Return FamilyContact
