@@ -102,6 +102,18 @@ Public Class ReportsATests
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
     End Sub
 
+    ''' <summary>J094: the hours per child are read from the attendance submitted (moved to the history) as from the working one.</summary>
+    <Fact>
+    Public Sub J094_ACF700_HoursOfSubmittedAttendance()
+        ' The family in a division of its own, its provider a child's home (H); February's 13 hours submitted.
+        Dim division = Sql("WITH d AS (INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""), " &
+                           "t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Home " & T & "', 'H', false) RETURNING ""ProviderTypeID""), " &
+                           "p AS (UPDATE ""tblProvider"" SET ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM t) WHERE ""ProviderID"" = " & Prov & "), " &
+                           "f AS (UPDATE ""tblFamily"" SET ""DivisionID"" = (SELECT ""DivisionID"" FROM d) WHERE ""FamilyID"" = " & Fam & ") SELECT ""DivisionID"" FROM d").ToString()
+        Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28')")
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", division, "StartDate", "02/01/2026", "StopDate", "02/28/2026"), "13.00")
+    End Sub
+
     <Fact>
     Public Sub J095_J102_J110_J112_AttendanceCounts()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString(), "DataSource", "1"}
