@@ -65,6 +65,16 @@ Public Class ReportsATests
         Assert.DoesNotContain("Payee " & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"MinimumPayment", "5000"}).ToArray()))
     End Sub
 
+    ''' <summary>J091/J092: the forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none.</summary>
+    <Fact>
+    Public Sub J091_J092_TheFormsAsTheyComePrintAndExport()
+        Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "MinimumPayment", "", "StartDate", "", "StopDate", "", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
+        AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T)
+        AssertPdf(Report("/Reports/_1099NECReport/DisplayReport", criteria), "Payee " & T)
+        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099MISCReport/Export", criteria))
+        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099NECReport/Export", criteria))
+    End Sub
+
     <Fact>
     Public Sub ScheduleMaxHoursCountOnlyTheRowsOfTheirPaymentType()
         ' The schedule's working copy has a 12-hour day of its payment type: over a 10-hour day for that type, not for another.
@@ -90,6 +100,18 @@ Public Class ReportsATests
         AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "99", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "There is no data for the criteria you entered for this report.")
         Assert.Contains("You must enter a start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StopDate", "12/31/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
+    End Sub
+
+    ''' <summary>J094: the hours per child are read from the attendance submitted (moved to the history) as from the working one.</summary>
+    <Fact>
+    Public Sub J094_ACF700_HoursOfSubmittedAttendance()
+        ' The family in a division of its own, its provider a child's home (H); February's 13 hours submitted.
+        Dim division = Sql("WITH d AS (INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""), " &
+                           "t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Home " & T & "', 'H', false) RETURNING ""ProviderTypeID""), " &
+                           "p AS (UPDATE ""tblProvider"" SET ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM t) WHERE ""ProviderID"" = " & Prov & "), " &
+                           "f AS (UPDATE ""tblFamily"" SET ""DivisionID"" = (SELECT ""DivisionID"" FROM d) WHERE ""FamilyID"" = " & Fam & ") SELECT ""DivisionID"" FROM d").ToString()
+        Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28')")
+        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", division, "StartDate", "02/01/2026", "StopDate", "02/28/2026"), "13.00")
     End Sub
 
     <Fact>

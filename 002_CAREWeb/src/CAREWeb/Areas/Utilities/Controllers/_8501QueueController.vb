@@ -35,8 +35,9 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
         End Sub
 
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
-            Dim FamilyContact As MELRATIA9600 = entityRecord
+            Dim FamilyContact As FENVARIO8501Queue = entityRecord
             PropertyList.Add("FamilyID")
+            PropertyList.Add("EffectiveDate")
 
             If TryUpdateModel(FamilyContact, PropertyList.ToArray, form.ToValueProvider()) Then
                 Return FamilyContact
