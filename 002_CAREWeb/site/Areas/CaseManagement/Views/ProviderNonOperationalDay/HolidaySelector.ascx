@@ -6,3 +6,4 @@
 <% Html.RenderPartial("_HolidaySelectorDetail") %>
 <input type="submit" value="Copy" />
 </form>
+<form data-call method="get" action="<%= Url.Action("HolidaySelectorDetail", "ProviderNonOperationalDay") %>"><label>Another year <input type="text" name="Year" /></label> <input type="submit" value="Its federal holidays" /></form>

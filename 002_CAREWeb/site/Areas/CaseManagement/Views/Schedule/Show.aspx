@@ -15,6 +15,7 @@
 <form data-call method="get" action="<%= Url.Action("NOATemplateSelection", "Schedule", New With {.id = CType(Nothing, Object), .ChildID = Model.ChildID}) %>">
     <label>NOA effective <input type="text" name="EffectiveDate" /></label> <label>category code <input type="text" name="NOACategoryCode" /></label>
     <label>option <input type="text" name="GenerateNOAOption" value="0" /></label> <input type="submit" value="NOA templates" />
+    <label>template (0: the category's) <input type="text" name="TemplateID" value="0" /></label> <button type="submit" data-call formaction="<%= Url.Action("GenerateNOA", "Schedule", New With {.id = CType(Nothing, Object), .ChildID = Model.ChildID}) %>">Generate the NOA</button>
 </form>
 <form data-call method="get" action="<%= Url.Action("UpdatePaymentNotesStatus", "Schedule", New With {.id = CType(Nothing, Object)}) %>">
     <label>Payment note <input type="text" name="statusID" /></label> <label>read <select name="Read"><option value="1">Yes</option><option value="0">No</option></select></label> <input type="submit" value="Mark the payment note" />

@@ -19,6 +19,7 @@
     <button type="submit" data-call formaction="<%= Q("AutoVarScheduleCriteria", "ID=0") %>">Generate variable rows (criteria)</button>
     <button type="submit" data-call formmethod="post" formaction="<%= A("CalculateTotals") %>">Totals</button>
     <button type="submit" data-call formaction="<%= A("GetChildSchoolHours") %>">Child's school hours</button>
+    <button type="submit" data-call formaction="<%= A("VariableScheduleSelection") %>">Regular or variable</button>
 </form>
 <form data-call method="get" action="<%= A("QuickPickScheduleRateBook") %>"><input type="hidden" name="ScheduleID" value="<%= ViewData("parentId") %>" /><input type="hidden" name="PaymentTypeCode" value="<%= ViewData("paymentTypeCode") %>" />
     <label>Rate type <input type="text" name="RateTypeID" /></label> <label>Program <input type="text" name="ProgramID" /></label>
