@@ -1,6 +1,6 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
 <%-- The provider search criteria; ProviderController.Search reads them from the query string. --%>
-<form method="get" action="<%= Url.Action("Search", "Provider") %>">
+<form method="get" novalidate="novalidate" action="<%= Url.Action("Search", "Provider") %>">
 <% For Each f In {"providerID", "providerName", "payeeName", "APID", "taxID", "licenseNumber", "phoneNumber", "CellPhoneNumber", "Email", "streetAddress", "city", "state", "zipCode"} %>
     <label for="<%= f %>"><%= f %></label> <%= Html.TextBox(f) %>
 <% Next %>
