@@ -5,7 +5,8 @@
     <form data-call method="post" action="<%= Url.Action("CreateAttendanceSheet") %>">
         <input type="hidden" name="UserID" value="<%= ViewData("UserID") %>" />
         <input type="hidden" name="DateCreated" value="<%= Date.Today.ToString("MM/dd/yyyy") %>" />
-        <label>Child ID <input name="ChildID" /></label> <label>Provider ID <input name="ProviderID" data-fill="<%= Url.Action("ChildProviderInfo") %>" data-get data-key="pvID" data-on="ChildID" /></label>
+        <label>Child ID <input name="ChildID" /></label> <span data-fill="<%= Url.Action("ChildName") %>" data-get data-key="name" data-on="ChildID"></span>
+        <label>Provider ID <input name="ProviderID" data-fill="<%= Url.Action("ChildProviderInfo") %>" data-get data-key="pvID" data-on="ChildID" /></label> <span data-fill="<%= Url.Action("providerName") %>" data-get data-key="name" data-on="ProviderID"></span>
         <label>Start <input name="StartDate" value="<%= CDate(ViewData("StartDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Stop <input name="StopDate" value="<%= CDate(ViewData("StopDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Program <select name="ProgramID"><option value=""></option>

@@ -17,11 +17,14 @@
         <label>Amount <input name="transactionAmount" /></label> <span data-fill="<%= Url.Action("TransactionAmountRemaining") %>" data-get data-on="familyID referenceNumber transactionAmount"></span>
         <input type="hidden" name="zeroBalance" value="false" /><input type="hidden" name="applyAmount" value="true" />
         <label>Division ID <input name="DivisionID" /></label>
+        <label>Program filter <input name="ProgramFilter" /></label> <input type="hidden" name="DisplayIDs" value="1" />
     </form>
     <p><button form="receipt" data-call formaction="<%= Url.Action("ShowDetail") %>">Invoices</button> <button form="receipt" data-call formmethod="post" formaction="<%= Url.Action("AutoApply") %>"
             data-checks='[{"url":"<%= Url.Action("CheckReferenceNumber") %>","get":true,"flag":"exists","message":"The reference number is already used for this family."},{"url":"<%= Url.Action("ValidateDivision") %>","get":true,"message":"You do not have rights to the family&#39;s division."}]'>Auto apply</button>
        <button form="receipt" data-call formmethod="post" formaction="<%= Url.Action("Post") %>">Post</button> <button form="receipt" formmethod="post" formaction="<%= Url.Action("DeleteReferenceNumber") %>">Delete receipt</button>
-       <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProvider") %>">Providers</button> <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProviderListing") %>">Provider count</button></p>
+       <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProvider") %>">Providers</button> <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProviderListing") %>">Provider count</button>
+       <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProgram") %>">Programs</button> <button form="receipt" formaction="<%= Url.Action("AddInvoice") %>">New invoice</button>
+       <button form="receipt" data-call formaction="<%= Url.Action("ClearExistingTransaction") %>">Clear the receipt's entries</button></p>
     <%-- Receipts left unposted, by the current user or all users; the users who post receipts; their receipts printed. --%>
     <form method="get" action="<%= Url.Action("Print") %>">
         <label>All users <select name="AllUsers"><option value="0">No</option><option value="1">Yes</option></select></label>

@@ -17,5 +17,10 @@
                 <form data-call method="post" action="<%= Url.Action("VoidTransaction") %>"><% For Each p In New RouteValueDictionary(key) %><input type="hidden" name="<%= p.Key %>" value="<%= If(p.Key = "void", (s.Void <> "Yes").ToString(), p.Value) %>" /><% Next %><input type="submit" value="<%= If(s.Void = "Yes", "Restore", "Void") %>" /></form></td></tr>
     <% Next %>
     </table>
+    <% Dim paged = TryCast(Model, Global.CAREWeb.Helpers.PaginatedList(Of CAREData.FamilyFeeHistorySummaryItem))
+   If paged IsNot Nothing AndAlso paged.HasNextPage Then
+       Dim values = New RouteValueDictionary(paged.NavigationRouteValues) : values("Page") = paged.PageIndex + 1 %>
+<p><%= Html.ActionLink("Next page", paged.NavigationAction, paged.NavigationController, values, Nothing) %></p>
+<% End If %>
     <% End If %>
 </asp:Content>

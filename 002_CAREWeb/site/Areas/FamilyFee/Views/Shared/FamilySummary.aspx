@@ -11,3 +11,8 @@
 <% Next %>
     <tr><td colspan="4">Grand total</td><td id="grandtotal"><%= CDec(If(ViewData("GrandTotal"), 0D)).ToString("0.00") %></td></tr>
 </table>
+<% Dim paged = TryCast(Model, Global.CAREWeb.Helpers.PaginatedList(Of CAREData.FamilyFeeEntry_Families))
+   If paged IsNot Nothing AndAlso paged.HasNextPage Then
+       Dim values = New RouteValueDictionary(paged.NavigationRouteValues) : values("Page") = paged.PageIndex + 1 %>
+<p><%= Html.ActionLink("Next page", paged.NavigationAction, paged.NavigationController, values, Nothing) %></p>
+<% End If %>

@@ -11,6 +11,7 @@
             <form data-call method="post" action="<%= Url.Action("Void") %>"><input type="hidden" name="CheckID" value="<%= item.CheckID %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" /><input type="submit" value="Void" /></form>
             <form data-call method="post" action="<%= Url.Action("Reconcile") %>"><input type="hidden" name="CheckID" value="<%= item.CheckID %>" /><input type="hidden" name="dataSource" value="<%= ViewData("DataSource") %>" />
                 <input type="hidden" name="IsReconcile" value="<%= (item.Reconciled <> "Yes").ToString() %>" /><input type="submit" value="<%= If(item.Reconciled = "Yes", "Unreconcile", "Reconcile") %>" /></form>
+            <form data-call method="post" action="<%= Url.Action("DeleteDetail", New With {.id = item.CheckID}) %>"><input type="submit" value="Delete" /></form>
         </td>
     </tr>
     <% Next %>

@@ -20,6 +20,6 @@
         <label>Exported from <input type="text" name="ExportStartDate" /></label> <label>to <input type="text" name="ExportStopDate" /></label>
         <label>From program <input type="text" name="TransferProgramID" value="<%= Html.AttributeEncode(Request.Form("ProgramID")) %>" /></label>
         <label>To program <input type="text" name="TransferProgramIDTo" value="0" /></label>
-        <input type="submit" value="Transfer" />
+        <input type="submit" value="Transfer" /> <button type="submit" data-call formmethod="get" formaction="<%= Url.Action("FundingSourceListing") %>">List the program's payments again</button>
     </form>
 </asp:Content>

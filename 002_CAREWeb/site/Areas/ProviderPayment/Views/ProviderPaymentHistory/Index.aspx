@@ -15,7 +15,8 @@
             <label>Provider <input type="text" name="ProviderID" /></label> <label>Provider AP ID <input type="text" name="ProviderAPID" /></label>
             <label>Category <select name="ProviderCategory"><option value="0">All</option><option value="1">Providers</option><option value="2">Vendors</option></select></label>
             <label>Method of payment <select name="MethodOfPayment"><option value="0">All</option><option value="1">Check</option><option value="2">Direct deposit</option></select></label>
-            <label>Specialist <input type="text" name="SpecialistID" /></label> <label>User <input type="text" name="UserID" /></label>
+            <label>Specialist <select name="SpecialistID" data-fill="<%= Url.Action("Specailist") %>" data-get data-on="IncludeInactive" data-key="specialist"><option value=""></option></select></label>
+            <label><input type="checkbox" name="IncludeInactive" value="true" /><input type="hidden" name="IncludeInactive" value="false" /> inactive specialists too</label> <label>User <input type="text" name="UserID" /></label>
             <label>Void <select name="Void"><option value="0">All</option><option value="1">Void</option><option value="2">Not void</option></select></label>
             <label>Exported <select name="Exported"><option value="0">All</option><option value="1">Exported</option><option value="2">Not exported</option></select></label>
             <label>Direct deposit exported <select name="ExportedForDirectDeposit"><option value="0">All</option><option value="1">Yes</option><option value="2">No</option></select></label>
@@ -49,7 +50,7 @@
     <form method="post" action="<%= Url.Action("FundingSourceTransfer") %>" data-checks="<%= Html.AttributeEncode("[" & division & "]") %>"><% criteria() %><input type="submit" value="List payments to transfer" /></form>
     <% End If %>
     <p><% If ViewData("CheckWritingOption") Then %><%= Html.ActionLink("Print checks", "PrintCheck") %> | <% End If %>
-       <%= Html.ActionLink("Print vouchers", "ShowCriteriaForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %>
+       <%= Html.ActionLink("Print vouchers", "ShowCriteriaForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %> | <%= Html.ActionLink("Clear", "Clear") %>
        <% If ViewData("GEARSExportOption") Then %> | <%= Html.ActionLink("GEARS export", "ShowExportGEARForm") %><% End If %></p>
     <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Voucher print form" /></form>
     <form data-call method="post" action="<%= Url.Action("ReleaseLockPayment") %>"><input type="submit" value="Release the payment history lock" /></form>

@@ -19,6 +19,7 @@
    total <span id="GrandTotal"><%= String.Format("{0:N2}", ViewData("GrandTotal")) %></span>; page <%= Model.PageIndex %> of <%= Model.TotalPages %>.</p>
 <% If Model.HasNextPage Then %>
 <form data-call method="get" action="<%= Url.Action(Model.NavigationAction, Model.NavigationController) %>">
-    <% For Each v In New RouteValueDictionary(Model.NavigationRouteValues) From {{"Page", Model.PageIndex + 1}} %><input type="hidden" name="<%= v.Key %>" value="<%= Html.AttributeEncode(v.Value) %>" /><% Next %>
+    <% Dim values = New RouteValueDictionary(Model.NavigationRouteValues) : values("Page") = Model.PageIndex + 1 ' the list's values hold Page (-1)
+       For Each v In values %><input type="hidden" name="<%= v.Key %>" value="<%= Html.AttributeEncode(v.Value) %>" /><% Next %>
     <input type="submit" value="Next page" /></form>
 <% End If %>

@@ -14,6 +14,7 @@
                 <input type="hidden" name="programID" value="<%= item.ProgramID %>" /><input type="hidden" name="startDate" value="<%= item.StartDate %>" />
                 <input type="hidden" name="stopDate" value="<%= item.StopDate %>" /><input type="hidden" name="userID" value="<%= item.UserID %>" />
                 <input type="submit" value="Hold / release" />
+                <button type="submit" data-call formaction="<%= Url.Action("DeleteDetail", New With {.ID = item.QueueID}) %>">Delete the line</button>
             </form>
             <form data-call method="post" action="<%= Url.Action("DeleteBulk") %>"><input type="hidden" name="Items" value="<%= item.strQueueID %>" /><input type="submit" value="Delete" /></form>
         </td>
@@ -22,6 +23,7 @@
 </table>
 <p>Total <span id="Total"><%= String.Format("{0:N2}", ViewData("Total")) %></span>, on hold <span id="TotalOnHold"><%= String.Format("{0:N2}", ViewData("TotalOnHold")) %></span>,
    to post <span id="TotalBalance"><%= String.Format("{0:N2}", ViewData("TotalBalance")) %></span>; page <%= Model.PageIndex %> of <%= Model.TotalPages %>.</p>
-<% If Model.HasNextPage Then %>
-<p><%= Html.ActionLink("Next page", Model.NavigationAction, Model.NavigationController, New RouteValueDictionary(Model.NavigationRouteValues) From {{"Page", Model.PageIndex + 1}}, Nothing) %></p>
+<% If Model.HasNextPage Then
+       Dim values = New RouteValueDictionary(Model.NavigationRouteValues) : values("Page") = Model.PageIndex + 1 ' the list's values hold Page (-1) %>
+<p><%= Html.ActionLink("Next page", Model.NavigationAction, Model.NavigationController, values, Nothing) %></p>
 <% End If %>

@@ -25,7 +25,8 @@
             <label>Method of payment <select name="methodOfPayment"><option value="0">All</option><option value="1">Check</option><option value="2">Direct deposit</option></select></label>
             <label>Child <input type="text" name="childID" /></label>
             <label>Family <input type="text" name="familyID" /></label>
-            <label>Specialist <input type="text" name="specialistID" /></label>
+            <label>Specialist <select name="specialistID" data-fill="<%= Url.Action("Specailist") %>" data-get data-on="IncludeInactive" data-key="specialist"><option value=""></option></select></label>
+            <label><input type="checkbox" name="IncludeInactive" value="true" /><input type="hidden" name="IncludeInactive" value="false" /> inactive specialists too</label>
             <label>Submitted by (user) <input type="text" name="userID" /></label>
             <label>Pay to <select name="payFamily"><option value="2">All</option><option value="0">Provider</option><option value="1">Family</option></select></label>
             <label>On hold <select name="onHold"><option value="2">All</option><option value="1">On hold</option><option value="0">Not on hold</option></select></label>
@@ -46,6 +47,11 @@
         <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
         <input type="submit" value="Hold selected" />
     </form>
+    <form data-call method="post" action="<%= Url.Action("HoldAll") %>">
+        <% criteria(True) %>
+        <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
+        <input type="submit" value="Hold all filtered" />
+    </form>
     <h3>Check for duplicates and post to vouchers</h3>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
         <% criteria(True) %>
@@ -56,5 +62,6 @@
         <% criteria(True) %>
         <input type="submit" value="Post" />
     </form>
-    <p><%= Html.ActionLink("Print pre-voucher report", "ShowCriteriaForm") %></p>
+    <p><%= Html.ActionLink("Print pre-voucher report", "ShowCriteriaForm") %> | <%= Html.ActionLink("Clear", "Clear") %></p>
+    <form data-call method="post" action="<%= Url.Action("PrintAction") %>"><% criteria(True) %><input type="submit" value="Pre-voucher print format" /></form>
 </asp:Content>
