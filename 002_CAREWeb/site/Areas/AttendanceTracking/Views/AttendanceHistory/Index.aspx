@@ -3,7 +3,8 @@
     <%  Dim v As Integer = If(ViewData("View"), 1)
         Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy") %>
     <h2>Attendance History</h2>
-    <p><%= Html.ActionLink("Monthly", "Index", New With {.AttendanceView = 1})%> | <%= Html.ActionLink("Daily", "Index", New With {.AttendanceView = 2})%> | <%= Html.ActionLink("Delete by dates", "DeleteDateCriteria")%></p>
+    <p><%= Html.ActionLink("Monthly", "Index", New With {.AttendanceView = 1})%> | <%= Html.ActionLink("Daily", "Index", New With {.AttendanceView = 2})%></p>
+    <form data-call method="get" action="<%= Url.Action("DeleteDateCriteria") %>"><input type="submit" value="Dates to delete" /></form>
     <p>Accounting closing date: <%= Html.Encode(ViewData("AccountClosingDate"))%></p>
     <%-- Show opens the history in place (data-call); the names and the child's providers are filled as the IDs change (data-fill). --%>
     <form data-call id="criteria" method="get" action="<%= Url.Action(If(v = 2, "ShowDetail_Daily", "ShowDetail")) %>">

@@ -1,7 +1,9 @@
 <%@ Page Title="Print checks" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Print checks</h2>
-    <form method="post" action="<%= Url.Action("PrintCheckReport", "VoucherReport", New With {.Area = "Reports"}) %>">
+    <%-- The history's print checks first whether the starting check number is used (CheckPreventCheckNumberReuse). --%>
+    <% Dim reuse = If(ViewContext.Controller.GetType().GetMethod("CheckPreventCheckNumberReuse") Is Nothing, "", " data-checks='[{""url"":""" & Url.Action("CheckPreventCheckNumberReuse") & """,""get"":true,""with"":{""CheckNumber"":""StartingCheckNumber"",""AccountID"":""CheckBankAccountID"",""ProgramID"":""=0"",""ProviderCategory"":""=0"",""MethodOfPayment"":""=0"",""Void"":""=0"",""DataSource"":""=1"",""PreviouslyPrinted"":""=0"",""ProviderAddress"":""Address""},""flag"":""duplicate"",""message"":""The starting check number is already used in the bank account, or these checks were printed before.""}]'") %>
+    <form method="post" action="<%= Url.Action("PrintCheckReport", "VoucherReport", New With {.Area = "Reports"}) %>"<%= reuse %>>
         <label>Division <input type="text" name="DivisionID" value="0" /></label>
         <label>Batch from <input type="text" name="BatchIDFrom" /></label> <label>to <input type="text" name="BatchIDTo" /></label>
         <label>Voucher from <input type="text" name="VoucherIDFrom" /></label> <label>to <input type="text" name="VoucherIDTo" /></label>
