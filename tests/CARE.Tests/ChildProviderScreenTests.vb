@@ -215,6 +215,29 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""isDuplicate"":false", PageCalls.CallCheck(Site, page, "/Provider/General/", "CheckForDuplicateTaxID", "TaxID", taxID & "1"))
     End Sub
 
+    ''' <summary>J057: the provider page opens the provider search in place, which finds the provider; the rate book tab saves the
+    ''' provider's rate book in place (SaveRateBook); a new schedule's form checks its provider (ValidateProvider) before it saves.</summary>
+    <Fact>
+    Public Sub ProviderSearchOpensInPlaceAndTheRateBookSavesInPlace()
+        Dim name = "Provider " & TestData.UniqueText()
+        Dim providerID = ChildProviderData.NewProvider(Site, name)
+        Dim search = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/Show/" & providerID), "Provider/ShowSearch")
+        Assert.Contains("/CaseManagement/Provider/Show/" & providerID & """", PageCalls.CallForm(Site, search, "/Provider/Search", "providerName", name))
+        Dim rateBook As New RateBook With {.Name = "Book " & TestData.UniqueText()}
+        Using db As New CAREEntities
+            db.RateBooks.AddObject(rateBook)
+            db.SaveChanges()
+        End Using
+        Dim tab = Site.GetPage("/CaseManagement/Provider/RateBook/" & providerID)
+        Assert.Contains("""RateBookID"":" & rateBook.ID, PageCalls.CallButton(Site, tab, "/Provider/RateBook/", "SaveRateBook", "RateBookID", rateBook.ID.ToString()))
+        Using db As New CAREEntities
+            Assert.Equal(rateBook.ID, db.Providers.Single(Function(p) p.ID = providerID).RateBookID.Value)
+        End Using
+        Dim add = Site.GetPage("/CaseManagement/Schedule/Add")
+        Assert.Contains("""pvHasType"":true", PageCalls.CallCheck(Site, add, "/Schedule/Create", "ValidateProvider", "ProviderID", providerID.ToString(), "StartDate", "01/01/2027", "StopDate", "06/30/2027"))
+        Assert.Contains("""pvHasType"":false", PageCalls.CallCheck(Site, add, "/Schedule/Create", "ValidateProvider", "ProviderID", "0"))
+    End Sub
+
     ''' <summary>The provider's tabs call their jobs' actions in place, each form as its tab gives it (J056-J065).</summary>
     <Theory>
     <InlineData("Contact", "CellPhoneContacts", "{""result"":false}")>
@@ -267,6 +290,39 @@ Public Class ChildProviderScreenTests
             Assert.Equal(providerID, schedule.ProviderID)
             Assert.Equal(#1/1/2027#, schedule.StartDate.Value)
         End Using
+    End Sub
+
+    ''' <summary>J071: the schedule page opens the schedule search in place, which finds the schedule; it lists its provider's
+    ''' classrooms and generates the child's notice from a template of the category; a new row names its program's fee schedule.</summary>
+    <Fact>
+    Public Sub ScheduleSearchOpensInPlaceAndThePageListsClassroomsAndGeneratesANotice()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, providerID)
+        Dim room = "Room " & TestData.UniqueText(), code = "C" & TestData.UniqueText(), text = "Notice " & TestData.UniqueText()
+        Site.Post("/CaseManagement/Provider/" & providerID & "/Classroom/Create", "ProviderID", providerID.ToString(), "Name", room, "MaximumEnrollment", "10")
+        Dim program As New Program With {.Name = "Program " & TestData.UniqueText(), .FamilyFeeSchedule = 2}
+        Using db As New CAREEntities
+            Dim type As New FamilyNOAType With {.Name = "Type " & code}
+            Dim category As New FamilyNOACategory With {.Name = "Category " & code, .Code = code}
+            db.FamilyNOATypes.AddObject(type)
+            db.FamilyNOACategories.AddObject(category)
+            db.Programs.AddObject(program)
+            db.SaveChanges()
+            db.FamilyNOATemplates.AddObject(New FamilyNOATemplate With {.FamilyNOATypeID = type.ID, .FamilyNOACategoryID = category.ID, .NOAText = text})
+            db.SaveChanges()
+        End Using
+        Dim page = Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID)
+        Dim search = PageCalls.CallForm(Site, page, "Schedule/ShowSearch")
+        Assert.Contains("/CaseManagement/Schedule/Show/" & scheduleID & """", PageCalls.CallForm(Site, search, "/Schedule/Search", "scheduleID", scheduleID.ToString()))
+        Assert.Contains("""name"":""" & room & """", PageCalls.CallFill(Site, page, "Classrooms"))
+        Dim noaID = Regex.Match(PageCalls.CallButton(Site, page, "NOATemplateSelection", "GenerateNOA", "EffectiveDate", "01/01/2027", "NOACategoryCode", code), """NOAID"":(\d+)").Groups(1).Value
+        Using db As New CAREEntities
+            Dim id = CInt(noaID)
+            Assert.Equal(text, db.FamilyNOAs.Single(Function(n) n.ID = id).NOAText)
+        End Using
+        Dim row = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0"), "href=""([^""]+/Add/[^""]*)"">Add row<").Groups(1).Value))
+        Assert.Contains("""familyFeeSchedule"":2", PageCalls.CallFill(Site, row, "ProgramFamilyFeeSchedule", "ProgramID", program.ID.ToString()))
     End Sub
 
     ''' <summary>J071: a new schedule with a provider at its maximum enrollment is flagged by the check its Add form names;
@@ -467,11 +523,13 @@ Public Class ChildProviderScreenTests
             End Sub)
     End Sub
 
-    ''' <summary>J063's check: paid non-operational days in the projection year beyond the maximum are refused by date.</summary>
+    ''' <summary>J063's checks: paid non-operational days in the projection year beyond the maximum are refused by date, and a
+    ''' paid day on the Add form (ValidateNonOpDays, before it saves), an unpaid one not.</summary>
     <Fact>
     Public Sub NonOperationalDaysBeyondTheLimitAreRefused()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Dim check = "/CaseManagement/Provider/" & providerID & "/NonOperationalDays/ValidateHolidaysExceedNonOpDaysLimit?ProviderID=" & providerID & "&nonOpDates="
+        Dim add = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/CaseManagement/Provider/NonOperationalDays/" & providerID), "href=""([^""]+/Add[^""]*)""").Groups(1).Value))
         ChildProviderData.WithOption("MaximumProviderNonOPDays", "1",
             Sub() ChildProviderData.WithOption("LimitationOnOnOpDaysWhenExceedMax", "1",
                 Sub()
@@ -479,10 +537,16 @@ Public Class ChildProviderScreenTests
                     Dim refused = Site.GetPage(check & "08/03/2026,08/04/2026")
                     Assert.Contains("""result"":0", refused)
                     Assert.Contains("Day(s) 08/04/2026 will not be saved.", refused)
+                    ChildProviderData.WithOption("MaximumProviderNonOPDays", "0",
+                        Sub()
+                            Assert.Equal("0", PageCalls.CallCheck(Site, add, "Create", "ValidateNonOpDays", "NonOperationalDate", "03/02/2027", "NonOperationalPay", "true").Trim())
+                            Assert.Equal("1", PageCalls.CallCheck(Site, add, "Create", "ValidateNonOpDays", "NonOperationalDate", "03/02/2027").Trim())
+                        End Sub)
                 End Sub))
     End Sub
 
-    ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them.</summary>
+    ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them; the
+    ''' holiday selector that the tab opens in place shows another year's holidays.</summary>
     <Fact>
     Public Sub CopiedFederalHolidaysAreFoundByTheirDates()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -490,6 +554,8 @@ Public Class ChildProviderScreenTests
         Site.GetPage(screen & "CopyFedsHolidays?Dates=&Year=2028&ProviderID=" & providerID)
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContent?parentId=" & providerID))
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2028,12/31/2028"))
+        Dim selector = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/NonOperationalDays/" & providerID), "HolidaySelector?")
+        Assert.Contains("value=""12/25/2029""", PageCalls.CallForm(Site, selector, "HolidaySelectorDetail", "Year", "2029"))
     End Sub
 
     ''' <summary>J058: the provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>
@@ -690,8 +756,8 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))
     End Sub
 
-    ''' <summary>J066: a provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
-    ''' it answers the reminder's completion date.</summary>
+    ''' <summary>J066, J055: a provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
+    ''' it on the selector its Edit page links answers the reminder's completion date, and is marked complete from that page.</summary>
     <Fact>
     Public Sub ProviderReminderIsAddedChangedAndGivenATask()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -714,12 +780,14 @@ Public Class ChildProviderScreenTests
         fields(7) = "06/01/2027" : fields(13) = "False"
         Assert.Contains("successfully updated", Site.Post(path & "Update/" & id & parent, fields))
         Assert.Contains("<td>6/1/2027</td><td>" & text & "</td>", Site.GetPage("/CaseManagement/Provider/Reminder/" & providerID))
-        Assert.Contains("value=""" & task.ID & """", Site.GetPage(path & "TaskSelector?providerID=" & providerID & "&ProviderComplianceID=" & id))
-        Site.Post(path & "UpdateTasks?providerID=" & providerID & "&ProviderComplianceID=" & id, "assigned_tasks", task.ID.ToString())
+        Dim selector = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(Site.GetPage(path & "Edit/" & id & parent), "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value))
+        Assert.Contains("value=""" & task.ID & """", selector)
+        PageCalls.CallForm(Site, selector, "UpdateTasks", "assigned_tasks", task.ID.ToString())
         Using db As New CAREEntities
             Dim given = db.ProviderComplianceTasks.Single(Function(t) t.ProviderComplianceID = id)
             Assert.Equal(task.ID, given.ComplianceTaskID)
             Assert.Contains("""completionDate"":""6/1/2027""", Site.GetPage(path & "RequeryCompletionDate?providerComplianceTaskID=" & given.ID))
+            Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", PageCalls.CallForm(Site, Site.GetPage(path & "Edit/" & id & parent), "MarkComplete"))
         End Using
     End Sub
 
@@ -744,7 +812,8 @@ Public Class ChildProviderScreenTests
         Dim edit = Site.GetPage(path & "Edit/" & id)
         Assert.Contains("""" & template.ID & """:""Letter|Dear provider""", PageCalls.CallFill(Site, edit, "RequeryRequestForDocTemplate", "TemplateTypeID", "2"))
         Assert.Contains("""letter"":1", PageCalls.CallFill(Site, edit, "FindTemplate", "TemplateID", template.ID.ToString()))
-        Site.Post(path & "UpdateDocuments/" & id, "assigned_documents", document.ID.ToString())
+        Dim selector = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(edit, "href=""([^""]+RequiredDocumentSelector[^""]+)""").Groups(1).Value))
+        PageCalls.CallForm(Site, selector, "UpdateDocuments", "assigned_documents", document.ID.ToString())
         Assert.Contains("{""" & document.ID & """:""" & document.Name & """}", PageCalls.CallButton(Site, edit, "Update", "RequiredDocuments"))
     End Sub
 
@@ -810,6 +879,33 @@ Public Class ChildProviderScreenTests
                                              ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
     End Function
 
+    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row fills the rates
+    ''' of its rate book row for the rate type and ages (RateBookDetailRate).</summary>
+    <Fact>
+    Public Sub EnrollmentOpensTheRowChoiceAndANewRowFillsItsRateBookRates()
+        Dim scheduleID = NewScheduleOfANewChild()
+        Dim enrollment = Site.GetPage("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0")
+        Assert.Contains("Regular schedule | Variable schedule", PageCalls.CallButton(Site, enrollment, "AutoScheduleCriteria", "VariableScheduleSelection"))
+        Dim rateBook As New RateBook With {.Name = "Book " & TestData.UniqueText()}
+        Dim rateType As New RateType With {.Name = "Daily " & TestData.UniqueText()}
+        Dim detail As New RateBookDetail
+        Using db As New CAREEntities
+            db.RateBooks.AddObject(rateBook)
+            db.RateTypes.AddObject(rateType)
+            db.SaveChanges()
+            detail.RateBookID = rateBook.ID
+            db.RateBookDetails.AddObject(detail)
+            db.SaveChanges()
+            db.RateBookDetailRates.AddObject(New RateBookDetailRate With {.RateBookDetailID = detail.ID, .EffectiveDate = #1/1/2026#, .StartAge = 0, .StopAge = 5,
+                                             .RateTypeID = rateType.ID, .FullTimeRate = 40, .PartTimeRate = 25, .FullFeeRate = 45})
+            db.SaveChanges()
+        End Using
+        Dim row = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(enrollment, "href=""([^""]+/Add/[^""]*)"">Add row<").Groups(1).Value))
+        Dim rates = PageCalls.CallFill(Site, row, "RateBookDetailRate", "RateBookDetailID", detail.ID.ToString(), "RateTypeID", rateType.ID.ToString(), "StartAge", "0", "StopAge", "5")
+        Assert.Contains("""FullTimeRate"":40", rates)
+        Assert.Contains("""PartTimeRate"":25", rates)
+    End Sub
+
     ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task
     ''' selector, changed (a record with a task), its task marked complete, and deleted.</summary>
     <Fact>
@@ -830,7 +926,9 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<h2>Edit ScheduleCompliance</h2>", Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False"))
         Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")
                                               WHERE c.""ScheduleComplianceID"" = @p0 AND c.""DueDate"" = '2027-05-15'", CInt(id)).ToString()
-        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", Site.Post("/CaseManagement/ScheduleComplianceTask/MarkComplete?scheduleComplianceTaskID=" & taskID))
+        Dim edited = Site.GetPage(screen & "Edit/" & id & "?parentId=" & scheduleID)
+        Assert.Contains("<option value=""" & taskID & """>" & taskName, edited)
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d", New Globalization.CultureInfo("en-US")) & """", PageCalls.CallForm(Site, edited, "MarkComplete"))
         Assert.Contains("""completionDate"":""""", Site.GetPage(screen & "RequeryCompletionDate?scheduleComplianceTaskID=" & taskID))
         Dim tab = "/CaseManagement/Schedule/Compliance/" & scheduleID
         Assert.Contains(screen & "Edit/" & id & "?", Site.GetPage(tab))
@@ -877,7 +975,7 @@ Public Class ChildProviderScreenTests
         Dim selector = Regex.Match(Site.GetPage(screen & "Edit/" & id), "href=""([^""]+RequiredDocumentSelector[^""]+)""").Groups(1).Value
         Assert.Contains(document, Site.GetPage(selector))
         Site.Post(screen & "UpdateDocuments/" & id, "assigned_documents", documentID)
-        Assert.Contains(document, Site.GetPage(screen & "RequiredDocuments/" & id))
+        Assert.Contains(document, PageCalls.CallButton(Site, Site.GetPage(screen & "Edit/" & id), "Update", "RequiredDocuments"))
         fields(7) = note & " changed"
         Assert.Contains(note & " changed", Site.Post(screen & "Update/" & id, fields))
         Assert.Equal("The certificate was successfully deleted.", Site.Post(screen & "Delete/" & id))

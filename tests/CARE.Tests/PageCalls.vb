@@ -67,7 +67,7 @@ Friend Module PageCalls
 
     ''' <summary>The answer that fills the page's element whose data-fill holds part, asked with its form's fields (and data-with) as care.js asks.</summary>
     Function CallFill(site As SiteFixture, page As String, part As String, ParamArray changes As String()) As String
-        Dim el = Regex.Match(page, "<(select|input) [^>]*data-fill=""(?<url>[^""]*" & Regex.Escape(WebUtility.HtmlEncode(part)) & "[^""]*)""[^>]*>")
+        Dim el = Regex.Match(page, "<(select|input|span) [^>]*data-fill=""(?<url>[^""]*" & Regex.Escape(WebUtility.HtmlEncode(part)) & "[^""]*)""[^>]*>")
         Assert.True(el.Success, "no data-fill for " & part)
         Dim form = Regex.Matches(page, "<form [^>]*>.*?</form>", RegexOptions.Singleline).Cast(Of Match)().First(Function(f) f.Index < el.Index AndAlso el.Index < f.Index + f.Length)
         Dim map = Regex.Match(el.Value, "data-with='([^']*)'").Groups(1).Value
