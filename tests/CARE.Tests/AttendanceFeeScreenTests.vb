@@ -157,7 +157,9 @@ Public Class AttendanceFeeScreenTests
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
-        Dim show = Regex.Match(Site.GetPage("/AttendanceTracking/AttendanceHistory?AttendanceView=1"), "<form data-call id=""criteria"" method=""get"" action=""([^""]*)""").Groups(1).Value
+        Dim index = Site.GetPage("/AttendanceTracking/AttendanceHistory?AttendanceView=1")
+        Assert.Contains("name=""CriteriaStartDate""", PageCalls.CallForm(Site, index, "DeleteDateCriteria"))
+        Dim show = Regex.Match(index, "<form data-call id=""criteria"" method=""get"" action=""([^""]*)""").Groups(1).Value
         Dim history = WebUtility.HtmlDecode(Site.GetPage(show & $"?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025"))
         Dim check = Regex.Match(history, "action=""[^""]*/Delete"" data-checks='\[\{""url"":""([^""]*)"",""flag"":""result"",""with"":\{""AttendanceDate"":""=([^""]*)""")
         Assert.Contains("""result"":0", Site.Post(check.Groups(1).Value, "childID", d.ChildID, "AttendanceDate", check.Groups(2).Value))
@@ -170,6 +172,9 @@ Public Class AttendanceFeeScreenTests
         Dim d As New AttendanceFeeData
         Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")
         Assert.Contains($"""pvID"":{d.ProviderID}", Site.GetPage(Fill(page, "ChildProviderInfo") & $"?ChildID={d.ChildID}&StartDate=03/01/2025&StopDate=03/31/2025"))
+        ' The child's and the provider's names beside their IDs.
+        Assert.Contains("""name"":""Kim Child", PageCalls.CallFill(Site, page, "ChildName", "ChildID", d.ChildID.ToString()))
+        Assert.Contains("""name"":""Provider ", PageCalls.CallFill(Site, page, "providerName", "ProviderID", d.ProviderID.ToString()))
     End Sub
 
     <Fact>
@@ -228,6 +233,23 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains($"{{""id"":{d.ChildID},""name"":""", Site.GetPage(Fill(newLine, "GetFamilyChildren") & "?familyID=" & d.FamilyID))
     End Sub
 
+    ''' <summary>J082: the fee summary of more families than a page holds links its next page (ShowDetailPage), which lists the rest.</summary>
+    <Fact>
+    Public Sub J082_TheFeeSummaryLinksItsNextPage()
+        Dim specialist = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""Active"") VALUES ('Sue', @p0, true) RETURNING ""SpecialistID""", "Pages" & TestData.UniqueText())
+        For i = 1 To 21
+            AttendanceFeeData.Execute("INSERT INTO ""tlnkFamilySpecialist"" (""FamilyID"", ""SpecialistID"", ""PrimarySpecialist"") VALUES (@p0, @p1, true)", New AttendanceFeeData().FamilyID, specialist)
+        Next
+        Dim criteria As String() = {"DivisionID", "1", "SpecialistID", specialist.ToString(), "StartDate", "03/01/2025", "StopDate", "03/31/2025", "PreviouslyBilled", "2"}
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Calculate"), criteria))
+        Dim summary = Site.GetPage(Button("/FamilyFee/FamilyFeeEntry", "Show") & "?" & SiteFixture.Form(criteria))
+        Assert.Equal(20, Regex.Matches(summary, "class=""total""").Count)
+        Dim nextPage = WebUtility.HtmlDecode(Regex.Match(summary, "href=""([^""]*)"">Next page<").Groups(1).Value)
+        Assert.Contains("ShowDetailPage?Page=2", nextPage)
+        Assert.Equal(1, Regex.Matches(Site.GetPage(nextPage), "class=""total""").Count)
+        Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Clear"), criteria))
+    End Sub
+
     <Fact>
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
@@ -239,6 +261,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         queue()
         Assert.Equal("84.00", Value(Site.GetPage($"/FamilyFee/FamilyFeeQueue/ShowDetail?DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025"), "grandtotal"))
+        Assert.Matches("""FeeTotal"":84(\.0+)?\}", PageCalls.CallFill(Site, Site.GetPage("/FamilyFee/FamilyFeeQueue"), "UpdateTotals", "FamilyID", d.FamilyID.ToString(), "StartDate", "03/01/2025", "StopDate", "03/31/2025"))
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeQueue", "Post"), filter))
         Assert.Equal(0, Count("SELECT count(*) FROM ""tblFamilyFeeQueue"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Assert.Equal(84D, d.Balance())
@@ -285,6 +308,25 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains($"<tr class=""summary""><td>{invoice}</td>", Site.GetPage(WebUtility.HtmlDecode(detail)))
     End Sub
 
+    ''' <summary>J080: the receipt lists the family's programs and opens a new invoice for it; an invoice of the receipt takes an
+    ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice).</summary>
+    <Fact>
+    Public Sub J080_TheReceiptsInvoicesTakeTheAmountAppliedAndItsProgramsAndNewInvoiceOpen()
+        Dim d As New AttendanceFeeData
+        Dim invoice = d.PostMarchFees()
+        Dim screen = "/FamilyFee/CashReceiptEntry"
+        Dim receipt = SiteFixture.Form("familyID", d.FamilyID, "referenceNumber", "S" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", "2", "paymentMethodID", "",
+                                       "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1", "ProgramFilter", "", "DisplayIDs", "1")
+        Assert.Contains("Kim Child", Site.GetPage(Button(screen, "Programs") & "?" & receipt))
+        Assert.Contains($"for receipt S{d.FamilyID}", Site.GetPage(Button(screen, "New invoice") & "?" & receipt))
+        Assert.Contains("""result"":true", Site.GetPage(Button(screen, "Clear the receipt's entries") & "?" & receipt))
+        Dim invoices = Site.GetPage(Button(screen, "Invoices") & "?" & receipt)
+        Assert.Contains("""amountRemaining"":10", PageCalls.CallForm(Site, invoices, "SaveInvoice", "amountApplied", "50"))
+        Assert.Contains("""amountRemaining"":5", PageCalls.CallButton(Site, invoices, "SaveInvoice", "SaveDetail", "amountApplied", "5"))
+        Assert.Contains("""isNew"":true", PageCalls.CallForm(Site, Site.GetPage(Button(screen, "Invoices") & "?" & receipt), "UpdateInvoice", "AppliedAmount", "20"))
+        Assert.Equal(3, Count("SELECT count(*) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0 AND ""InvoiceID"" = @p1", d.FamilyID, invoice))
+    End Sub
+
     <Fact>
     Public Sub J081_J083_J085_TheFeeScreensFillInTheFamilysName()
         Dim d As New AttendanceFeeData
@@ -293,6 +335,22 @@ Public Class AttendanceFeeScreenTests
             Assert.Contains(name, Site.GetPage(Fill(Site.GetPage("/FamilyFee/" & screen), "PopulateFamilyName") & "?familyID=" & d.FamilyID))
         Next
         Assert.Contains("""action"":""PrintStatement""", Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeHistory"), "action=""([^""]*/PrintAction)""").Groups(1).Value))
+    End Sub
+
+    ''' <summary>J083: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement.</summary>
+    <Fact>
+    Public Sub J083_TheStatementIsPrintedFromItsPage()
+        Dim d As New AttendanceFeeData
+        d.PostMarchFees()
+        Dim statement = PageCalls.CallForm(Site, Site.GetPage("/FamilyFee/FamilyFeeHistory"), "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
+        Assert.Contains("name=""StartDate"" value=""04/01/2025""", statement)
+        Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
+        Dim form = Regex.Match(statement, "<form method=""post"" action=""([^""]*FamilyFeeStatementReport[^""]*)"">.*?</form>", RegexOptions.Singleline)
+        Dim fields = FormFields(form.Value).ToList()
+        fields(fields.IndexOf("FamilyID") + 1) = d.FamilyID.ToString()
+        Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, WebUtility.HtmlDecode(form.Groups(1).Value), SiteFixture.Form(fields.ToArray())))
+        Assert.StartsWith("%PDF", pdf)
+        Assert.Contains(name, pdf)
     End Sub
 
     <Fact>
