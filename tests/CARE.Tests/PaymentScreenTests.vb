@@ -142,7 +142,8 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
-    ''' <summary>J090: the queue's items held by their queue IDs.</summary>
+    ''' <summary>J090: the queue's items held by their queue IDs; held and released as filtered (HoldAll), a line deleted from the
+    ''' list (DeleteDetail), the pre-voucher print format told, and the specialists listed for the criteria.</summary>
     <Fact>
     Public Sub QueueHoldsTheSelectedItems()
         Dim c = PaymentCase.Create()
@@ -152,6 +153,16 @@ Public Class PaymentScreenTests
         Dim hold = Attribute(Site.GetPage(Area & "ProviderPaymentQueue"), "<form data-call method=""post"" action=""([^""]*HoldSelected)""")
         Assert.Contains("""result"":true", Site.Post(hold, "SelectedItems", items, "hold", "true"))
         Assert.DoesNotContain("<span id=""TotalOnHold"">0.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
+        Dim queue = Site.GetPage(Area & "ProviderPaymentQueue")
+        Assert.Contains("""success""", PageCalls.CallForm(Site, queue, "HoldAll", "childID", c.Child, "hold", "false"))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""OnHold""")))
+        Assert.Contains("""action"":""Form""", PageCalls.CallForm(Site, queue, "PrintAction"))
+        Dim specialist = "Spec" & c.Tag
+        PaymentCase.Scalar($"INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""Active"") VALUES ('Sam', '{specialist}', true)")
+        Assert.Contains($"{specialist},Sam", PageCalls.CallFill(Site, queue, "ProviderPaymentQueue/Specailist", "IncludeInactive", "false"))
+        Dim before = CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}"))
+        Assert.Contains("""result"":true", PageCalls.CallButton(Site, Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria), "/Hold", "DeleteDetail"))
+        Assert.Equal(before - 1, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
     End Sub
 
     <Fact>
@@ -210,6 +221,7 @@ Public Class PaymentScreenTests
         Assert.Contains("<input type=""text"" id=""VoucherDateFrom"" name=""VoucherDateFrom"" value=""12/1/2026"" />", form)
         Dim fields = FormFields(form)
         Assert.Contains($"TransferProgramID={c.Program}&", fields)
+        Assert.Contains("""total"":1080", PageCalls.CallButton(Site, page, "TransferFundingSource", "FundingSourceListing"))
         Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentHistory/TransferFundingSource", fields.Replace("TransferProgramIDTo=0", "TransferProgramIDTo=" & other.ToString())))
         Assert.Equal(0L, PaymentCase.Scalar($"SELECT count(*) FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child} AND ""ProgramID"" <> {other}"))
     End Sub
@@ -263,6 +275,20 @@ Public Class PaymentScreenTests
 
         Site.Post(Area & "CheckRegister/Void", "CheckID", check.ToString(), "dataSource", "1")
         Assert.Contains("<td>Yes</td><td>Yes</td><td>1,080.00</td>", Site.GetPage(Area & list))
+
+        ' J089: the history's check printing is refused a starting number already used in the account (the option on).
+        PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreventCheckNumberReuse'")
+        Try
+            Dim print = Site.GetPage(Area & "ProviderPaymentHistory/PrintCheck")
+            Assert.Contains("""duplicate"":""True""", PageCalls.CallCheck(Site, print, "PrintCheckReport", "CheckPreventCheckNumberReuse", "CheckBankAccountID", bank.ToString(), "StartingCheckNumber", number.ToString()))
+            Assert.Contains("""duplicate"":""False""", PageCalls.CallCheck(Site, print, "PrintCheckReport", "CheckPreventCheckNumberReuse", "CheckBankAccountID", bank.ToString(), "StartingCheckNumber", (number + 1).ToString()))
+        Finally
+            PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'PreventCheckNumberReuse'")
+        End Try
+
+        ' J086: the check is deleted from the register's list.
+        Assert.Contains("""result"":true", PageCalls.CallForm(Site, Site.GetPage(Area & list), "CheckRegister/DeleteDetail"))
+        Assert.DoesNotContain($"<td>{number}</td>", Site.GetPage(Area & list))
     End Sub
 
     ''' <summary>J089: with DirectDepositExportFormat 2 the direct deposit export is the ACH file: 94-character records in
