@@ -48,6 +48,10 @@ Public Class MvcApplication
 
         AreaRegistration.RegisterAllAreas()
 
+        ' Views are found whatever the case an action or view is named in (CaseBlindViewEngine).
+        ViewEngines.Engines.Clear()
+        ViewEngines.Engines.Add(New CaseBlindViewEngine())
+
         RegisterRoutes(RouteTable.Routes)
 
         'PDF convert fails if the network doesn't support TLS 1.2
@@ -94,4 +98,32 @@ Public Class MvcApplication
 
     End Sub
 
+End Class
+
+' The WebForms view engine, finding a view's file whatever the case of its name, as the case-blind file system that
+' the views were written for does (an action named "list" renders List.aspx).
+Public Class CaseBlindViewEngine
+    Inherits WebFormViewEngine
+
+    Protected Overrides Function FileExists(controllerContext As ControllerContext, virtualPath As String) As Boolean
+        Return Found(virtualPath) IsNot Nothing
+    End Function
+
+    Protected Overrides Function CreateView(controllerContext As ControllerContext, viewPath As String, masterPath As String) As IView
+        Return MyBase.CreateView(controllerContext, If(Found(viewPath), viewPath), If(String.IsNullOrEmpty(masterPath), masterPath, If(Found(masterPath), masterPath)))
+    End Function
+
+    Protected Overrides Function CreatePartialView(controllerContext As ControllerContext, partialPath As String) As IView
+        Return MyBase.CreatePartialView(controllerContext, If(Found(partialPath), partialPath))
+    End Function
+
+    ''' <summary>The virtual path of the file of that name in its folder, in the case its name is written in; Nothing where there is none.</summary>
+    Private Shared Function Found(virtualPath As String) As String
+        Dim file = System.Web.Hosting.HostingEnvironment.MapPath(virtualPath)
+        If IO.File.Exists(file) Then Return virtualPath
+        Dim folder = IO.Path.GetDirectoryName(file)
+        If Not IO.Directory.Exists(folder) Then Return Nothing
+        Dim name = IO.Directory.GetFiles(folder).Select(Function(f) IO.Path.GetFileName(f)).FirstOrDefault(Function(n) String.Equals(n, IO.Path.GetFileName(file), StringComparison.OrdinalIgnoreCase))
+        Return If(name Is Nothing, Nothing, System.Web.VirtualPathUtility.GetDirectory(virtualPath) & name)
+    End Function
 End Class

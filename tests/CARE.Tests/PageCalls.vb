@@ -31,7 +31,8 @@ Friend Module PageCalls
         Dim form = FindForm(page, part)
         Assert.True(form.Success, "no form for " & part)
         Dim action = WebUtility.HtmlDecode(form.Groups("action").Value)
-        If Regex.IsMatch(form.Value, "^<form [^>]*method=""get""") Then Return site.GetPage(Query(action, Fields(form, changes)))
+        ' A browser sends a plain GET form's fields in place of its action's query; care.js adds them to it (data-call).
+        If Regex.IsMatch(form.Value, "^<form [^>]*method=""get""") Then Return site.GetPage(Query(If(Regex.IsMatch(form.Value, "^<form [^>]*data-call"), action, action.Split("?"c)(0)), Fields(form, changes)))
         Return site.Post(action, Fields(form, changes).ToArray())
     End Function
 

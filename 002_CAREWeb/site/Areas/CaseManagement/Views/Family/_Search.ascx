@@ -1,6 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- The family search criteria: Family/Search reads them by these names. --%>
-<form method="get" action="<%= Url.Action("Search", "Family", New With {.Area = "CaseManagement"}) %>">
+<%-- The family search criteria: Family/Search reads them by these names; its results open in place, and the family's
+     rules (its ID required) are not this search's (novalidate). --%>
+<form data-call novalidate="novalidate" method="get" action="<%= Url.Action("Search", "Family", New With {.Area = "CaseManagement"}) %>">
     Family ID <input type="text" name="familyID" />
     Name <input type="text" name="familyName" />
     <select name="PrimarySecondary"><option value="0">Both parents</option><option value="1">Primary</option><option value="2">Secondary</option></select>

@@ -7,10 +7,10 @@
     <label>Inactive too <input type="checkbox" name="ShowInactive" value="1" /></label><input type="hidden" name="ShowInactive" value="0" /> <input type="submit" value="List by dates" />
 </form>
 <p><a href="<%= Url.Action("Add", "ProviderPaymentRMRAlert", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderPaymentRMRAlert", New With {.parentId = Model.ID}) %>
-<form method="get" action="<%= Url.Action("AddAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object), .providerID = Model.ID}) %>">
+<form method="get" action="<%= Url.Action("AddAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>"><%= Html.Hidden("providerID", Model.ID) %>
     <label>Child ID <input type="text" name="childID" /></label> <label>From <input type="text" name="startDate" /></label> <label>to <input type="text" name="stopDate" /></label>
     <input type="submit" value="Add an RMR alert for the child" />
-    <button type="submit" data-call formaction="<%= Url.Action("ListContentAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object), .providerID = Model.ID}) %>">The child's RMR alerts</button>
-    <button type="submit" data-call formaction="<%= Url.Action("ListContentBySearchDates", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object), .providerID = Model.ID}) %>">RMR alerts by dates</button>
+    <button type="submit" data-call formaction="<%= Url.Action("ListContentAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">The child's RMR alerts</button>
+    <button type="submit" data-call formaction="<%= Url.Action("ListContentBySearchDates", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">RMR alerts by dates</button>
 </form>
 </asp:Content>

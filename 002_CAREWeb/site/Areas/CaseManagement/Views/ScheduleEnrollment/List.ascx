@@ -7,9 +7,15 @@
 <h3>Schedule rows (<%= ViewData("paymentTypeCode") %>)</h3>
 <p>
 <% If ViewData("HasAddRights") = 1 Then %><a href="<%= R("Add") %>">Add row</a> |<% End If %>
-<a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a> |
-<a href="<%= Url.RouteUrl("ScheduleEnrollment_SaveChanges", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = view}) %>">Save changes</a>
+<a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a>
 </p>
+<% ' The rows are saved to the schedule with its certification notes (the schedule's page's, as they stand) and alerts to add to its payment notes.
+   Dim schedule = TryCast(If(ViewContext.ParentActionViewContext IsNot Nothing, ViewContext.ParentActionViewContext.ViewData.Model, Nothing), CAREData.Schedule) %>
+<form data-call method="post" action="<%= Url.RouteUrl("ScheduleEnrollment_SaveChanges", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = view}) %>">
+    <label>Regular certificate notes <textarea name="RegularCertificateNotes"><%= Html.Encode(If(schedule Is Nothing, "", schedule.CertificationNoteRegular)) %></textarea></label>
+    <label>Vacation certificate notes <textarea name="VacationCertificateNotes"><%= Html.Encode(If(schedule Is Nothing, "", schedule.CertificationNoteVacation)) %></textarea></label>
+    <label>Alerts <textarea name="ScheduleAlerts"></textarea></label> <input type="submit" value="Save changes" />
+</form>
 <% Html.RenderAction("ScheduleDetailListContent", "ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .paymentTypeCode = ViewData("paymentTypeCode"), .ScheduleDetailView = view}) %>
 <% ' In place: the generation's criteria (fixed and variable rows), the rows' totals, the child's school hours, and the rate book's rates to pick from.
    Dim A = Function(action As String) Url.Action(action, "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object), .id = CType(Nothing, Object)})

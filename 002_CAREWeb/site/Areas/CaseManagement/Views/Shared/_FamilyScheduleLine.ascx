@@ -41,7 +41,7 @@
 </form>
 <% If Not adding AndAlso k = "Employment" Then
        Dim lineDays As IEnumerable(Of Object) = Model.FamilyEmploymentScheduleDetailDaysTemp %>
-<form method="post" action="<%= Url.Action("detailDays") & "?" & schedKey & "=" & ViewData(schedKey) & "&" & lineKey & "=" & Model.ID %>">
+<form data-call method="post" action="<%= Url.Action("detailDays") & "?" & schedKey & "=" & ViewData(schedKey) & "&" & lineKey & "=" & Model.ID %>">
     <p><% For i = 0 To 6 %><label><%= Html.CheckBox(days(i), lineDays.Any(Function(x) CInt(x.DayID) = i + 1)) %> <%= days(i) %></label> <% Next %>
        <input type="submit" value="Save days" /></p>
 </form>

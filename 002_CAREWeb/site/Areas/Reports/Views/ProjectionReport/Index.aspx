@@ -4,7 +4,7 @@
     <% Dim fields = " StartDate StopDate DivisionID~0 FamilyID~0 ChildID~0 ProgramID~0 ProgramGroupID~0 ScheduleID~0 ProviderID~0 SpecialistID~0"
        If CType(ViewData("ProjectionProcessSecurityObject"), CAREData.SecurityRight).CanView Then %>
     <h3>Process the projection</h3>
-    <% Html.RenderPartial("ReportCriteria", "ProcessProjection" & fields) %>
+    <% Html.RenderPartial("ReportCriteria", "ProcessProjection()" & fields) %>
     <p><%= Html.ActionLink("Projection status", "Status") %></p>
     <% End If
        If ViewData("ShowPending") Then fields &= " PendingStartDate PendingStopDate" %>

@@ -11,6 +11,7 @@
    ViewData("RateBookDetailDisplay") = ViewData("RateDisplay")
    ViewData("CopyRateBookDetailID") = ViewData("RatebookDetailID")
    ViewData("CopyFromEffectiveDate") = ViewData("LastEffectiveDate")
+   ViewData("CalledFromPv") = False ' the setting is opened from the rate book, not from a provider
    ViewData("FormMethod") = "get"
    ViewData("FormAction") = "RateBookDetailRate" : Html.RenderPartial("_ActionForm")
    ViewData("FormCall") = True

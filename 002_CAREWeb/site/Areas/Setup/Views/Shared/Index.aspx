@@ -13,6 +13,7 @@
             Dim form = New ViewDataDictionary(ViewData)
             form("FormAction") = other
             form("FormMethod") = "get"
+            form("FormCall") = other = "Copy" ' the track copy's criteria are a fragment, opened in place
             Html.RenderPartial("_ActionForm", Nothing, form)
         Next
         ' A screen's further forms (its folder's _MoreForms).
