@@ -60,8 +60,8 @@
 <%  ' Each day's absence is checked (ValidateAbsence) against the best interest and unexcused limits before the grid posts.
     Dim checks As New List(Of Object)
     For Each a In Model
-        ' Each row gives its own child: the daily and the month and classroom grids list several children.
-        Dim w = New Dictionary(Of String, String) From {{"AbsenceTypeID", "AbsenceTypeID_" & a.Attendance.ID}, {"AbsenceDate", "=" & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy")}, {"View", "=" & If(daily, 2, 1)}, {"ChildID", "=" & a.Attendance.ChildID}}
+        ' Each row gives its own child (the daily and the month and classroom grids list several), in place of the grid's childID.
+        Dim w = New Dictionary(Of String, String) From {{"AbsenceTypeID", "AbsenceTypeID_" & a.Attendance.ID}, {"AbsenceDate", "=" & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy")}, {"View", "=" & If(daily, 2, 1)}, {"childID", "=" & a.Attendance.ChildID}}
         checks.Add(New With {.url = Url.Action("ValidateAbsence"), .flag = "bestInterestIsValid", .ok = True, .[with] = w, .message = "Best interest absences over the limit on " & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") & "."})
         checks.Add(New With {.url = Url.Action("ValidateAbsence"), .flag = "unexcusedIsValid", .ok = True, .[with] = w, .message = "Unexcused absences over the limit on " & a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") & "."})
     Next %>

@@ -325,6 +325,8 @@ Public Class MELRATIA9600ReportController
 
 			'this will set up the report as a virtual file to be ready to be dumped to the screen
 			myRpt = Preview(False, 0, False)
+			' The report's headers (an inline PDF of its length) are not this answer's, which is empty.
+			Response.ClearHeaders()
 
 			'this part saves the report to documents
 			'usually this will happen automatically for you when you tie it to another screen, such as a provider
