@@ -100,6 +100,13 @@ Public Class AttendanceFeeScreenTests
             Assert.Contains("""result"":true", Site.Post("/AttendanceTracking/AttendanceEntry/CalculateBulkAttendance", criteria))
             Dim grid = Site.Post("/AttendanceTracking/AttendanceEntry/ShowDetail", criteria)
             Assert.Equal(5, Regex.Matches(grid, "class=""day""").Count)
+            If week(0) = "" Then
+                ' Each row's absence check names its child: an unexcused absence (none allowed) is flagged here as on the monthly grid.
+                Dim up = AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Unexcused','UP',false,false) RETURNING ""AbsenceTypeID""")
+                Dim check = Regex.Match(WebUtility.HtmlDecode(grid), "\{""url"":""([^""]*)"",""flag"":""unexcusedIsValid"",""ok"":true,""with"":\{""AbsenceTypeID"":""AbsenceTypeID_\d+"",""AbsenceDate"":""=([^""]*)"",""View"":""=1"",""childID"":""=(\d+)""")
+                Assert.Equal(d.ChildID.ToString(), check.Groups(3).Value)
+                Assert.Contains("""unexcusedIsValid"":""False""", Site.Post(check.Groups(1).Value, "childID", check.Groups(3).Value, "AbsenceTypeID", up.ToString(), "AbsenceDate", check.Groups(2).Value, "View", "1"))
+            End If
             Dim submit = Regex.Match(grid, "<form[^>]* id=""attendance"" method=""post"" action=""([^""]*)""").Groups(1).Value
             Assert.Contains("""success"":""1""", Site.Post(submit, FormFields(grid)))
         Next

@@ -350,7 +350,10 @@ Public Class ChildProviderScreenTests
             Assert.Contains("ScheduleEnrollment/GenerateVarSchedule", PageCalls.CallButton(Site, rows, "AutoScheduleCriteria", "AutoVarScheduleCriteria"))
             Assert.Contains("""schoolHoursID"":0", PageCalls.CallButton(Site, rows, "AutoScheduleCriteria", "GetChildSchoolHours"))
             Assert.Contains("<th>Rate book row</th>", PageCalls.CallForm(Site, rows, "QuickPickScheduleRateBook", "RateTypeID", rateTypeID.ToString()))
-            Assert.Contains("The schedule was successfully updated!", Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts="))
+            ' The changes are saved in place (the answer is JSON), with the certification notes as the page gives them.
+            Assert.Contains("<form data-call method=""post"" action=""" & route & "SaveScheduleChanges/0""", rows)
+            Assert.Contains("The schedule was successfully updated!", PageCalls.CallForm(Site, rows, "SaveScheduleChanges", "RegularCertificateNotes", "Note " & scheduleID))
+            Assert.Equal("Note " & scheduleID, AttendanceFeeData.Scalar("SELECT ""CertificationNoteRegular"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0", scheduleID))
             Using db As New CAREEntities
                 Dim row = db.ScheduleDetails.Single(Function(d) d.Schedule.ID = scheduleID)
                 Assert.Equal(45D, row.WeeklyHours.Value)

@@ -28,7 +28,11 @@ Public Class FamilyScreenTests
         Dim lastName = "Fam" & TestData.UniqueText()
         Dim id = AddFamily(lastName, "PrimaryHomePhone", "(555) 123-4567", "PrimaryCellPhone", "5559876543")
 
-        Dim results = Site.GetPage("/CaseManagement/Family/Search?PrimarySecondary=0&showTerminated=2&familyName=" & lastName & "&CellPhoneNumber=9876543")
+        ' The family page's search: its results open in place, and the family's rules (its ID required) are not the search's.
+        Site.GetPage("/CaseManagement/Family/StatusEntry/" & id)
+        Dim searchPage = Site.GetPage("/CaseManagement/Family/Show/0")
+        Assert.Contains("<form data-call novalidate=""novalidate"" method=""get"" action=""/CaseManagement/Family/Search""", searchPage)
+        Dim results = PageCalls.CallForm(Site, searchPage, "Family/Search", "familyName", lastName, "CellPhoneNumber", "9876543")
         Assert.Contains(">" & id & "</a>", results)
         Assert.Contains("1 families found.", results)
         Assert.Contains("0 families found.", Site.GetPage("/CaseManagement/Family/Search?PrimarySecondary=2&showTerminated=2&familyName=" & lastName))
@@ -655,7 +659,11 @@ Public Class FamilyScreenTests
         Dim line = Site.Post("/CaseManagement/Family" & kind & "ScheduleDetail/Create?" & schedule, "Variable", "false", "StartTime", "08:00", "StopTime", "14:00", "Hours", "6", "WeeklyHours", "30")
         Dim lineKey = Regex.Match(line, "Family" & kind & "ScheduleDetailID=\d+").Value
         Assert.Contains("/Family" & kind & "Schedule/Update?Header=&family" & kind & "ID=" & parent & "&" & schedule, line)
-        If kind = "Employment" Then Site.Post("/CaseManagement/FamilyEmploymentScheduleDetail/detailDays?" & schedule & "&" & lineKey, "Mon", "true", "Wed", "true")
+        If kind = "Employment" Then
+            ' The line's days are saved in place (the answer is bare text), by the form the line's page gives.
+            Assert.Contains("<form data-call method=""post"" action=""/CaseManagement/FamilyEmploymentScheduleDetail/detailDays?", line)
+            Assert.Equal("Add 2Add 4", PageCalls.CallForm(Site, line, "FamilyEmploymentScheduleDetail/detailDays", "Mon", "true", "Wed", "true"))
+        End If
         Dim shown = Site.Post(screen & "Update?Header=h&" & parentKey & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "12", "Memo", "second")
         Assert.Contains("<td>08:00</td><td>14:00</td><td>6.0000</td>", shown)
         Dim saved = "FROM ""tblFamily" & kind & "ScheduleDetail"" d JOIN ""tblFamily" & kind & "Schedule"" s USING (""Family" & kind & "ScheduleID"") WHERE s.""Family" & kind & "ID"" = " & parent

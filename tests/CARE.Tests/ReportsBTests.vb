@@ -140,7 +140,10 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub J133_TheTasksListIsTheComplianceTypes()
-        Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ComplianceReport"), "data-fill=""([^""]+)""[^>]*data-on=""ComplianceType""").Groups(1).Value
+        Dim page = Site.GetPage("/Reports/ComplianceReport")
+        ' As the page comes (type All), the task is 0: all tasks, which the report's rule lets through.
+        Assert.Matches("<select id=""ComplianceTaskID"" name=""ComplianceTaskID""[^>]*><option value=""0"">", page)
+        Dim fill = System.Text.RegularExpressions.Regex.Match(page, "data-fill=""([^""]+)""[^>]*data-on=""ComplianceType""").Groups(1).Value
         Assert.Contains("""name"":""Recertify " & T & """", Site.GetPage(fill & "?ComplianceTypeID=1"))
         Assert.DoesNotContain("Recertify " & T, Site.GetPage(fill & "?ComplianceTypeID=3"))
     End Sub

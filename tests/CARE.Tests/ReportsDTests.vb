@@ -121,6 +121,8 @@ Public Class ReportsDTests
         ' March, 300 queued for March: revised, the payments and queue and the projection of the other months.
         Dim criteria = "StartDate=07/01/2025&StopDate=06/30/2026&DivisionID=0&FamilyID=0&ChildID=0&ProgramID={G}&ProgramGroupID=0&ScheduleID=0" &
                        "&ProviderID={P}&SpecialistID=0"
+        ' The page calls the process in place (its answer is JSON).
+        Assert.Contains("<form data-call method=""post"" action=""/Reports/ProjectionReport/ProcessProjection""", Site.GetPage("/Reports/ProjectionReport"))
         Assert.Contains("""success"":0", Report("/Reports/ProjectionReport/ProcessProjection", criteria))
         Assert.Contains("""currentRecord""", Site.GetPage("/Reports/ProjectionReport/ProjectionStatus_CheckStatus"))
         AssertPdf(Report("/Reports/ProjectionReport/DisplayReport", criteria), "Program {T}|Kid{T}, Kim|1234.5600|250.0000|1300.0000|1784.5600")
@@ -138,6 +140,9 @@ Public Class ReportsDTests
         ' February has an attendance sheet already: only March is requested, unless previously printed ones are included.
         Dim criteria = "DivisionID=0&ProviderID={P}&StartMonth=2&StartYear=2026&StopMonth=3&StopYear=2026"
         AssertPdf(Report("/Reports/ProviderPaymentRequestReport/DisplayReport", criteria), "Kim Kid{T}|Pat Fam{T}|March 2026|50.0000|CASE{T}")
+        For Each page In {"", "/CountByProvider"}
+            Assert.Contains("<form data-call method=""post"" action=""/Reports/ProviderPaymentRequestReport/Count""", Site.GetPage("/Reports/ProviderPaymentRequestReport" & page))
+        Next
         Assert.Contains("""count"":1", Report("/Reports/ProviderPaymentRequestReport/Count", criteria))
         Assert.Contains("""count"":2", Report("/Reports/ProviderPaymentRequestReport/Count", criteria & "&IncludePreviouslyPrinted=true"))
         AssertPdf(Report("/Reports/ProviderPaymentRequestReport/PrintCountByProviderReport", criteria), "Provider {T}|1")
@@ -179,13 +184,18 @@ Public Class ReportsDTests
     <Fact>
     Public Sub J188_SavedApplicationSignedAndFiledInTheFamilyDocuments()
         Dim criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
+        ' The page calls the saves in place (a number, nothing), as the signature's page its save (JSON).
+        Dim page = Site.GetPage("/Reports/MELRATIA9600Report")
+        Assert.Contains("<form data-call method=""post"" action=""/Reports/MELRATIA9600Report/Save9600Report""", page)
+        Assert.Contains("<form data-call method=""post"" action=""/Reports/MELRATIA9600Report/SaveToDocument""", page)
+        Assert.Contains("<form data-call method=""post"" action=""/Reports/MELRATIA9600Report/SaveSignature""", Site.GetPage("/Reports/MELRATIA9600Report/SignatureCriteriaForm"))
         Dim id = Report("/Reports/MELRATIA9600Report/Save9600Report", criteria)
         AssertPdf(Report("/Reports/MELRATIA9600Report/DisplayReport", criteria & "&ReportID=" & id), "CASE{T}|" & Date.Today.ToString("M/d/yyyy"))
         Assert.Contains("name=""Signature""", Site.GetPage("/Reports/MELRATIA9600Report/SignatureCriteriaForm"))
         Dim png = "data:image/png;base64,iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAAAAAA6fptVAAAACklEQVR4nGNgAAAAAgABSK+kcQAAAABJRU5ErkJggg=="
         Assert.Contains("Success", Site.Post("/Reports/MELRATIA9600Report/SaveSignature", "Signature", png))
         Assert.Equal(png, Sql("SELECT ""Image"" FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = " & id))
-        Report("/Reports/MELRATIA9600Report/SaveToDocument", criteria & "&ReportID=" & id)
+        Assert.Equal("", Report("/Reports/MELRATIA9600Report/SaveToDocument", criteria & "&ReportID=" & id))
         Assert.Equal("%PDF", Sql("SELECT convert_from(substr(""DocumentData"", 1, 4), 'UTF8') FROM ""tblFamilyDocument"" WHERE ""FamilyID"" = " & Fam &
                                  " AND ""DocumentDescription"" = 'Signed 9600 Report 03/02/2026'"))
     End Sub

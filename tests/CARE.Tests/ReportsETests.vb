@@ -308,6 +308,8 @@ Public Class ReportsETests
         Dim page = Site.GetPage("/Reports/StatusNoteReport")
         Dim statuses = System.Text.RegularExpressions.Regex.Match(page, "data-fill=""([^""]+)""[^>]*data-on=""ReportFormat""").Groups(1).Value
         Assert.Contains("""Waiting " & T & """:""", Site.GetPage(statuses & "?statusCategory=2"))
+        ' The list holds the statuses of the format the page comes with (family) before any change.
+        Assert.Matches("<select id=""StatusIDs"" [^>]*>.*<option value=""\d+"">Moving E</option>", page)
         Dim export = System.Text.RegularExpressions.Regex.Match(page, "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
         AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, export, Fill("ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026"))), "Pat Fam{T}|Moving E")
     End Sub
@@ -326,6 +328,8 @@ Public Class ReportsETests
     <Fact>
     Public Sub J232_MasterListComparesCareWithTheImport()
         ' The county's row has other dates than the schedule (which has no stop), and its second row matches no CARE child.
+        ' Its form offers the export format that it reads, the first chosen as the page comes.
+        Assert.Matches("action=""/Reports/Stage1InvoicingReport/DisplayMasterListReport""[^>]*>((?!</form>)[\s\S])*<select id=""isExcelExport"" name=""isExcelExport"">\s*<option value=""1"">", Site.GetPage("/Reports/Stage1InvoicingReport"))
         Dim csv = Report("/Reports/Stage1InvoicingReport/DisplayMasterListReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&isExcelExport=1")
         Assert.Contains(Fill(",C{T},P1{T},""Kid{T}, Kim"",1/1/2026,6/30/2026,Dates differ"), csv)
         Assert.Contains(Fill("""Solo{T}, Sue"",2/1/2026,2/28/2026,Not in CARE"), csv)
@@ -343,6 +347,11 @@ Public Class ReportsETests
     Public Sub J234_TheProviderTypesListFollowsTheLicensedChoice()
         Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SubsidizedProviderReport"), "data-fill=""([^""]+)""[^>]*data-on=""ExcludeLicensedProvider""").Groups(1).Value
         Assert.Contains(""":""Center " & T & """", Site.GetPage(fill & "?ExcludeLicensed=false"))
+        ' The page comes with licensed providers excluded, and the list with the types of that choice.
+        Sql("INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Home " & T & "', '02', false), ('Licensed " & T & "', '11', false)")
+        Dim page = Site.GetPage("/Reports/SubsidizedProviderReport")
+        Assert.Matches("<select id=""ProviderTypeIDs"" [^>]*>.*<option value=""\d+"">Home " & T & "</option>", page)
+        Assert.DoesNotContain("Licensed " & T, page)
     End Sub
 
     <Fact>

@@ -270,6 +270,10 @@ Public Class SetupScreenTests
         Dim detailID = AttendanceFeeData.Scalar($"SELECT ""RateBookDetailID"" FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}").ToString()
         Assert.Contains("name=""RateBookDetailID"" value=""" & detailID & """", saved)
         Assert.All({detail, sheet, saved}, Sub(fragment) Assert.DoesNotContain("<html", fragment))
+        ' Its advanced setting opens in place as the detail offers it, and its form saves the detail's inactive date.
+        Dim setting = SendForm(saved, "RateBook/AdvanceSetting", True)
+        SendForm(setting, "RateBook/UpdateRateBookDetail", True, "InactiveDate", "06/30/2036")
+        Assert.Equal(#6/30/2036#, CDate(AttendanceFeeData.Scalar($"SELECT ""InactiveDate"" FROM ""tblRateBookDetail"" WHERE ""RateBookDetailID"" = {detailID}")))
         Assert.Contains("""validate"":true", SendForm(saved, "RateBook/DeleteDetailRate", True))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
     End Sub
@@ -321,6 +325,17 @@ Public Class SetupScreenTests
         Site.Post("/Setup/CaseNumberInputMask/Create?parentId=0", "ID", length, "Length", length, "Value", "M" & length)
         Assert.Contains("<td>M" & length & "</td><td>" & length & "</td>", Site.GetPage("/Setup/CaseNumberInputMask"))
         Site.Post("/Setup/CaseNumberInputMask/Delete/" & length)
+    End Sub
+
+    ''' <summary>J325: the track copy's criteria (a fragment) open in place, and its Paste (JSON) is called there.</summary>
+    <Fact>
+    Public Sub TrackCopyOpensInPlaceWithItsPaste()
+        Dim index = Site.GetPage("/Setup/SchoolTrack")
+        Assert.Contains("<form data-call method=""get"" action=""/Setup/SchoolTrack/Copy""", index)
+        Dim copy = PageCalls.CallForm(Site, index, "SchoolTrack/Copy")
+        Assert.DoesNotContain("<html", copy)
+        Assert.Contains("<form data-call method=""post"" action=""/Setup/SchoolTrack/Paste""", copy)
+        Assert.Contains("""result"":false", PageCalls.CallForm(Site, copy, "SchoolTrack/Paste", "Type", "1", "TrackIDFrom", "0", "TrackIDTo", "0", "StartDate", "01/01/2027", "Stopdate", "12/31/2027"))
     End Sub
 
     <Fact>

@@ -294,6 +294,12 @@ Public Class UtilitiesScreenTests
         ' Each property asks in place whether it is one of the system's own (SystemProperty): this one is not.
         Dim systemProperty = Regex.Match(list, "<form data-call method=""get"" action=""([^""]+/SystemProperty)""><input type=""hidden"" name=""ObjectControlPropertyID"" value=""(\d+)""")
         Assert.Equal("False", Site.GetPage(systemProperty.Groups(1).Value & "?ObjectControlPropertyID=" & systemProperty.Groups(2).Value))
+        ' The form's rule for the value names its text box (so an empty one is refused), and the property's page lists all of the control's.
+        Dim add = Site.GetPage("/Utilities/CustomProperties/" & controlID & "/Add")
+        Assert.Contains("""Field"":""Value""", add)
+        Assert.Contains("<input type=""text"" id=""Value"" name=""PropertyValue""", add)
+        Dim all = Regex.Match(Site.GetPage("/Utilities/CustomProperties/" & controlID & "/Show/" & systemProperty.Groups(2).Value), "<a href=""([^""]+)"">All properties</a>").Groups(1).Value
+        Assert.Contains("Shown label", Site.GetPage(all))
     End Sub
 
     <Fact>
