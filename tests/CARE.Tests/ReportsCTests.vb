@@ -262,7 +262,8 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J153_FeeProjectionProcessAndReport()
         Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}
-        Assert.Contains("<form", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
+        ' The page calls the process in place (its answer is JSON).
+        Assert.Contains("<form data-call method=""post"" action=""/Reports/FamilyFeeProjectionReport/ProcessProjection""", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
         Site.Post("/Reports/FamilyFeeProjectionReport/ProcessProjection", criteria)
         ' January to June 2026 at 12.34 a weekday (22, 20, 22, 22, 21 and 22 days); February and March were billed
         ' (300 and 75.50), so the revised projection is those plus January, April, May and June projected.
