@@ -20,7 +20,7 @@ Public Class AttendanceFeeScreenTests
         Dim fields As New List(Of String)
         For Each m As Match In Regex.Matches(form, "<input([^>]*)/?>")
             Dim name = Regex.Match(m.Groups(1).Value, "name=""([^""]*)""").Groups(1).Value
-            If name = "" OrElse (m.Value.Contains("type=""checkbox""") AndAlso Not m.Value.Contains("checked")) Then Continue For
+            If name = "" OrElse ((m.Value.Contains("type=""checkbox""") OrElse m.Value.Contains("type=""radio""")) AndAlso Not m.Value.Contains("checked")) Then Continue For
             fields.Add(name) : fields.Add(WebUtility.HtmlDecode(Regex.Match(m.Groups(1).Value, "value=""([^""]*)""").Groups(1).Value))
         Next
         For Each m As Match In Regex.Matches(form, "<select name=""([^""]*)"">(.*?)</select>", RegexOptions.Singleline)

@@ -238,6 +238,13 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub J105_TheAttendanceHistoryShownPrintsItsHistory()
+        Dim shown = CallForm(Site, Page("/AttendanceTracking/AttendanceHistory?AttendanceView=1"), "ShowDetail", "ChildID", Kid.ToString(), "ProviderID", Prov.ToString(),
+                             "StartDate", "02/01/2026", "StopDate", "02/28/2026")
+        AssertPdf(CallForm(Site, shown, "AttendanceHistoryReport/DisplayReport"), "Kid" & T & ", Kim", "Room " & T, "5.0000")
+    End Sub
+
+    <Fact>
     Public Sub J106_AttendanceHoursByMonth()
         AssertPdf(Report("/Reports/AttendanceHoursByMonthReport/DisplayReport", "StartDate", "01/01/2026", "StopDate", "03/31/2026", "SortGroupBy", "1",
                          "FamilyID", Fam.ToString()), "Fam" & T & ", Pat", "02/2026", "13.0000", "6.50")
@@ -257,6 +264,13 @@ Public Class ReportsATests
         ' February's sheet was printed already: counted only with the reprints.
         AssertPdf(Report("/Reports/AttendanceSheetReport/PrintCountByProviderReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/01/2026",
                          "StopDate", "04/30/2026", "IncludePreviouslyPrintedAttendanceSheets", "true"), "Provider " & T, "3")
+    End Sub
+
+    <Fact>
+    Public Sub J108_TheSheetsPageOpensTheCountByProviderPage()
+        Dim counts = CallForm(Site, Page("/Reports/AttendanceSheetReport"), "/CountByProvider", "TALREVANFormatID", "0")
+        AssertPdf(CallForm(Site, counts, "PrintCountByProviderReport", "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "04/30/2026",
+                           "IncludePreviouslyPrintedAttendanceSheets", "true"), "Provider " & T, "3")
     End Sub
 
     <Fact>
@@ -313,6 +327,13 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
+    Public Sub J115_TheCaseloadsHeaderIsEditedFromItsPage()
+        Dim header = CallForm(Site, Page("/Reports/CalWORKsCaseloadReport"), "ModifyHeader", "id", "1")
+        Assert.Contains("value=""Analyst " & T & """", CallForm(Site, header, "SaveHeader", "CalWORKsAnalyst", "Analyst " & T, "AgencyName", "Agency " & T))
+        Assert.Contains("value=""Analyst " & T & """", CallForm(Site, Page("/Reports/CalWORKsCaseloadReport"), "ModifyHeader", "id", "1"))
+    End Sub
+
+    <Fact>
     Public Sub J117_Caseload()
         AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "GroupBy", "2", "ShowChildren", "true"),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "Program " & T)
@@ -354,11 +375,12 @@ Public Class ReportsATests
     Public Sub J119_J120_CCB18DetailAndCD9400()
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
         ' The CCB-18 form itself shows the header values posted with it and the comments of the division's saved header.
-        Site.Fetch(Site.Cookies, "/Reports/CCB18Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "ContactPerson", "Cora", "Comments", "Comment " & T))
+        ' Each header is opened from its report's page (the division's ModifyHeader) and saved with that page's form.
+        CallForm(Site, CallForm(Site, Page("/Reports/CCB18Report"), "ModifyHeader", "id", "1"), "SaveHeader", "ContactPerson", "Cora", "Comments", "Comment " & T)
         AssertPdf(Report("/Reports/CCB18Report/DisplayReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DateSubmitted", "03/01/2026",
                          "CountyName", "County " & T, "Version", "V" & T), "Comment " & T, "County " & T, "V" & T, "February", "03/01/2026")
         ' The division's header (agency name) saved on its screen heads the CD-9400.
-        Site.Fetch(Site.Cookies, "/Reports/CD9400Report/SaveHeader/1", SiteFixture.Form("DivisionID", "1", "AgencyName", "Agency " & T, "Site", "Site " & T))
+        CallForm(Site, CallForm(Site, Page("/Reports/CD9400Report"), "ModifyHeader", "id", "1"), "SaveHeader", "AgencyName", "Agency " & T, "Site", "Site " & T)
         AssertPdf(Report("/Reports/CD9400Report/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "2", "AgencyOwnedCenter", "0"),
                   "Kim Kid" & T, "8", "@", "A", "Agency " & T)
     End Sub

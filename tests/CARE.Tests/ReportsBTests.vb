@@ -160,7 +160,9 @@ Public Class ReportsBTests
                       "Kim Kid{T}|Pat Fam{T}|Payee {T}|P{T}|31.5000")
         Next
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
-        Assert.Contains("""Success""", Report("/Reports/CertificateReport/SaveSignature", "ReportID=" & certificate & "&Signature=iVBORw0KGgo" & T))
+        ' The certificates page opens the certificate's signature form, which saves it.
+        Dim sign = CallForm(Site, Site.GetPage("/Reports/CertificateReport"), "SignatureCriteriaForm", "CertificateID", certificate.ToString())
+        Assert.Contains("""Success""", CallForm(Site, sign, "SaveSignature", "Signature", "iVBORw0KGgo" & T))
         Assert.Equal("iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tcertCertificateImage"" WHERE ""CertificateID"" = " & certificate))
         Assert.Contains("You must enter an effective date.", Report("/Reports/CertificateReport/PrintFamilyCertificate", "DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1"))
     End Sub

@@ -110,8 +110,9 @@ Public Class ReportsCTests
                          "TransactionStopDate", "12/31/2026")
         AssertPdf(receipts, "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
         Assert.DoesNotContain("(PP" & Fam & ")", receipts)
-        ' The register is reached from fee entry (no criteria page of its own): the fees of February and March, 150 twice and 75.50.
-        AssertPdf(Post("/Reports/FamilyFeeRegisterReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
+        ' The register is printed from the fee queue's criteria (Print register): the fees of February and March, 150 twice and 75.50.
+        Dim register = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeQueue"), "formaction=""([^""]+)"">Print register").Groups(1).Value
+        AssertPdf(Post(register, "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
                        "StopDate", "03/31/2026", "InvoiceDate", "03/01/2026"),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")
     End Sub
@@ -214,7 +215,8 @@ Public Class ReportsCTests
         ' Only the billed families: ours has no fee in January.
         Assert.DoesNotContain("Pat Fam" & T, Report("/Reports/FamilyFeeListingReport/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026",
                               "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "1", "FamilyStatusID", "0"))
-        Using book As New ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/FamilyFeeListingReport/ExportReport", SiteFixture.Form(criteria))))
+        Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/FamilyFeeListingReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        Using book As New ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, SiteFixture.Form(criteria))))
             Dim cells = book.Workbook.Worksheets.First().Cells.Select(Function(c) c.Text).ToList()
             Assert.Contains("Pat Fam" & T, cells)
             Assert.Contains("$12.34", cells)
@@ -249,8 +251,8 @@ Public Class ReportsCTests
         ' Off cash aid, 4321 for a household of 13 falls in the reduced band.
         Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam)
         Assert.Equal(1, Sql("SELECT ""Reduced"" FROM ""srptFoodProgramEligibility""(1, " & Prov & ", 0, '2026-03-01', '2026-03-31', 1, 1, 1)"))
-        Site.Post("/Reports/FoodProgramEligibilityReport/SaveHeader/0", "AgencyName", "Header " & T)
-        Assert.Contains("value=""Header " & T & """", Site.GetPage("/Reports/FoodProgramEligibilityReport/ModifyHeader/0"))
+        CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FoodProgramEligibilityReport"), "ModifyHeader", "id", "0"), "SaveHeader", "AgencyName", "Header " & T)
+        Assert.Contains("value=""Header " & T & """", CallForm(Site, Site.GetPage("/Reports/FoodProgramEligibilityReport"), "ModifyHeader", "id", "0"))
     End Sub
     <Fact>
     Public Sub J153_FeeProjectionProcessAndReport()
@@ -266,9 +268,10 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J171_FENVARIO9516DWithHeader()
         Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
-        Site.Post("/Reports/FENVARIO9516DReport/SaveHeader/" & division, "AgencyName", "Agency " & T, "County", "County " & T, "VendorCode", "V1",
-                  "FENVARIOAnalyst", "Ann", "ContractNumber", "K1")
-        Assert.Contains("value=""County " & T & """", Site.GetPage("/Reports/FENVARIO9516DReport/ModifyHeader/" & division))
+        ' The division's header is opened from the report's page and saved with its form.
+        CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FENVARIO9516DReport"), "ModifyHeader", "id", division), "SaveHeader", "AgencyName", "Agency " & T,
+                 "County", "County " & T, "VendorCode", "V1", "FENVARIOAnalyst", "Ann", "ContractNumber", "K1")
+        Assert.Contains("value=""County " & T & """", CallForm(Site, Site.GetPage("/Reports/FENVARIO9516DReport"), "ModifyHeader", "id", division))
         ' March: 22 weekdays of enrollment, 2 attended (on 2 days of operation) and 1 excused; before it in the fiscal
         ' year, January and February's 42 weekdays with 1 attended.
         Dim file = Report("/Reports/FENVARIO9516DReport/DisplayReport", "DataSource", "1", "DivisionID", division, "StartDate", "03/01/2026",
@@ -289,6 +292,11 @@ Public Class ReportsCTests
         Assert.Contains(String.Format(name, T), file)
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
+    <Fact>
+    Public Sub J164_TheExportFormExportsTheFamily()
+        Assert.Contains("Fam" & T, CallForm(Site, Site.GetPage("/Reports/FamilyReport"), "FamilyReport/ExportReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "FamilyTermShow", "2", "ChildTermShow", "2"))
+    End Sub
+
     <Fact>
     Public Sub J164_FamilyWithoutIncomeHistoryUnderTheFormsEmptySizeAndIncome()
         Sql("DELETE FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" IN (SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam & "); " &
@@ -311,9 +319,10 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
         Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
-        Site.Post("/Reports/FoodProgramApplicationReport/SaveHeader/" & division, "CenterName", "Center " & T, "Address", "5 Elm", "City", "Town",
-                  "ZipCode", "95000", "PhoneNumber", "5305551212")
-        Assert.Contains("value=""Center " & T & """", Site.GetPage("/Reports/FoodProgramApplicationReport/ModifyHeader/" & division))
+        ' The division's header is opened from the report's page and saved with its form.
+        CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FoodProgramApplicationReport"), "ModifyHeader", "id", division), "SaveHeader", "CenterName", "Center " & T,
+                 "Address", "5 Elm", "City", "Town", "ZipCode", "95000", "PhoneNumber", "5305551212")
+        Assert.Contains("value=""Center " & T & """", CallForm(Site, Site.GetPage("/Reports/FoodProgramApplicationReport"), "ModifyHeader", "id", division))
         AssertPdf(Report("/Reports/FoodProgramApplicationReport/DisplayReport", "EffectiveDate", "03/01/2026", "DivisionID", division, "FamilyID", Fam.ToString()),
                   "Center " & T, "5 Elm Town 95000", "Kid" & T, "Kim")
         ' A child row and a parent row with the month's 4321 of wages, in the reduced band for 13.
@@ -412,6 +421,8 @@ Public Class ReportsCTests
         ' February's payment (1234.56, one child) is in the fiscal year before March; the child's Stage 2 times out in the third month.
         AssertPdf(Report("/Reports/FENVARIO9500APReport/DisplayReport", "DivisionID", division.ToString(), "Month", "3", "Year", "2026", "DataSource", "1"),
                   "3/31", "1234.5600")
+        ' The report's page opens the division's accounting entry.
+        Assert.Contains("<h2>Accounting Entry</h2>", CallForm(Site, Site.GetPage("/Reports/FENVARIO9500APReport"), "AccountingEntry", "DivisionID", division.ToString()))
         Assert.Equal("1234.5600,0,1,1,1", Sql("SELECT concat_ws(',', ""Stage2PaymentPrior"", ""Stage2PaymentCurrent"", ""Stage2TransferFromStage1Prior"", " &
                      """Stage2PaymentChildrenPrior"", ""Stage2ChildrenTimeOutMonth3"") FROM ""srptFENVARIO9500AP""(" & division & ", '2026-03-01', '2026-03-31', 1, false)"))
     End Sub
@@ -516,9 +527,10 @@ Public Class ReportsCTests
         Assert.Equal(1, CInt(Sql("SELECT count(*) FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & Fam & " AND ""NOAText"" = 'Owed " & T & "' AND ""DelinquentFee""")))
         ' The signature is kept for the notice printed last in the session.
         Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1")
-        Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())
-        Assert.Contains("SaveSignature", Site.GetPage("/Reports/FamilyNOAReport/SignatureCriteriaForm"))
-        Assert.Contains("Success", Site.Post("/Reports/FamilyNOAReport/SaveSignature", "Signature", "data:image/png;base64,iVBORw0KGgo" & T))
+        Dim notices = Site.GetPage("/Reports/FamilyNOAReport")
+        CallForm(Site, notices, "FamilyNOAReport/DisplayReport", "ID", noa.ToString())
+        Dim sign = Site.GetPage(System.Text.RegularExpressions.Regex.Match(notices, "href=""([^""]+/SignatureCriteriaForm)""").Groups(1).Value)
+        Assert.Contains("Success", CallForm(Site, sign, "SaveSignature", "Signature", "data:image/png;base64,iVBORw0KGgo" & T))
         Assert.Equal("data:image/png;base64,iVBORw0KGgo" & T, Sql("SELECT ""Image"" FROM ""tlnkFamilyNOAImage"" WHERE ""FamilyNOAID"" = " & noa))
     End Sub
 End Class

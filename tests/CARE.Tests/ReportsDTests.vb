@@ -101,6 +101,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J192_TheExportButtonExportsTheUnpaidMonth()
+        Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/OutstandingInvoicesReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, "DivisionID=0&ProviderID=" & Prov & "&Year=2026&Month=4")))
+            Assert.Contains(book.Workbook.Worksheets(1).Cells, Function(c) c.Text.Contains("Kid" & T))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub J196_PaymentSummaryByMonth()
         AssertPdf(Report("/Reports/PaymentSummaryReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=04/30/2026&DataSource=1&ProgramID={G}"),
                   "Fam{T}, Pat|111-22-3333|February 2026|March 2026|1784.5600")
@@ -141,6 +149,19 @@ Public Class ReportsDTests
         Assert.Contains("""count"":1", Report("/Reports/ProviderPaymentRequestReport/Count", criteria))
         Assert.Contains("""count"":2", Report("/Reports/ProviderPaymentRequestReport/Count", criteria & "&IncludePreviouslyPrinted=true"))
         AssertPdf(Report("/Reports/ProviderPaymentRequestReport/PrintCountByProviderReport", criteria), "Provider {T}|1")
+    End Sub
+
+    <Fact>
+    Public Sub J212_TheRequestsPageOpensTheCountByProviderPage()
+        Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ProviderPaymentRequestReport"), "href=""([^""]+/CountByProvider)""").Groups(1).Value
+        AssertPdf(CallForm(Site, Site.GetPage(link), "PrintCountByProviderReport", "ProviderID", Prov.ToString(), "StartMonth", "2", "StartYear", "2026",
+                           "StopMonth", "3", "StopYear", "2026"), "Provider {T}|1")
+    End Sub
+
+    <Fact>
+    Public Sub J181_TheRecordsPageOpensTheCenterBasedReport()
+        Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ImmunizationRecordReport"), "href=""([^""]+/CenterBasedCriteria)""").Groups(1).Value
+        Assert.Contains("Kid" & T, CallForm(Site, Site.GetPage(link), "DisplayReport_CenterBased", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026"))
     End Sub
 
     <Fact>
@@ -266,9 +287,11 @@ Public Class ReportsDTests
 
     <Fact>
     Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
-        Assert.Contains("Header was successfully updated.", Site.Post("/Reports/PersonalRightsReport/SaveHeader/1", "DivisionID", "1",
+        ' The division's header is opened from the report's page and saved with its form.
+        Dim header = CallForm(Site, Site.GetPage("/Reports/PersonalRightsReport"), "ModifyHeader", "id", "1")
+        Assert.Contains("Header was successfully updated.", CallForm(Site, header, "SaveHeader",
                         "AgencyName", "Licensing " & T, "Address", "5 Gov St", "City", "Capital", "Zip", "95814", "PhoneNumber", "9165551234"))
-        Assert.Contains("Licensing " & T, Site.GetPage("/Reports/PersonalRightsReport/ModifyHeader/1"))
+        Assert.Contains("Licensing " & T, CallForm(Site, Site.GetPage("/Reports/PersonalRightsReport"), "ModifyHeader", "id", "1"))
         AssertPdf(Report("/Reports/PersonalRightsReport/DisplayReport", "DivisionID=1&ProviderID={P}&AgencyOwnedCenter=2&StartDate=02/02/2026&StopDate=02/13/2026"),
                   "Licensing {T}|5 Gov St|Capital|Kim Kid{T}")
     End Sub

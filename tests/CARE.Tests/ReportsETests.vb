@@ -284,15 +284,30 @@ Public Class ReportsETests
 
     <Fact>
     Public Sub J226_J230_ExportsHoldTheRows()
-        Dim csv = Report("/Reports/SSAMonthlyChildCareReport/ExportReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&" &
-                         "ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1&isExcelExport=1")
+        ' Each page's own export form and button.
+        Dim csv = CallForm(Site, Site.GetPage("/Reports/SSAMonthlyChildCareReport"), "SSAMonthlyChildCareReport/ExportReport", "DivisionID", "1",
+                           "ScheduleEffectiveDateFrom", "2/1/2026", "ScheduleEffectiveDateTo", "2/28/2026", "UseMainAddress", "1", "isExcelExport", "1")
         Assert.Contains(Fill(",{Fam},{Kid},Fam{T},Pat,2 Oak St,True,English,,2345.6700,3,"), csv)
-        Site.GetPage("/Reports/SchoolDistrictReport")
-        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/SchoolDistrictReport/ExportReport", "ID=0")))
+        Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SchoolDistrictReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, "ID=0")))
             Dim cells = book.Workbook.Worksheets(1).Cells.Select(Function(c) c.Text).ToList()
             Assert.Contains("School " & T, cells)
             Assert.Contains("District " & T, cells)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub J225_TheRostersExportButtonExportsTheChildren()
+        Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/RosterReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
+        AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, export, Fill("ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1"))),
+                  "Provider {T}|Kid{T}, Kim")
+    End Sub
+
+    <Fact>
+    Public Sub J229_TheSMSPageOpensTheExceptionsCriteria()
+        Dim exceptions = CallForm(Site, Site.GetPage("/Reports/SMSUtilityReport"), "/Criteria", "id", "1", "PhoneNumbers", "555" & Fam)
+        Assert.Contains("555" & Fam, exceptions)
+        AssertPdf(CallForm(Site, exceptions, "DisplayExceptionReport", "StartDate", "2/1/2026", "StopDate", "2/28/2026", "StatusID", "1"), "M{T}|Pat Fam{T}|555{Fam}")
     End Sub
 
     <Fact>
@@ -333,7 +348,9 @@ Public Class ReportsETests
 
     <Fact>
     Public Sub J234_SubsidizedProviderExportAndItsHeader()
-        Assert.Contains("value=""V" & T & """", Report("/Reports/SubsidizedProviderReport/SaveHeader/1", "DivisionID=1&VendorNumber=V{T}"))
+        ' The division's header is opened from the report's page and saved with its form.
+        Dim header = CallForm(Site, Site.GetPage("/Reports/SubsidizedProviderReport"), "ModifyHeader", "id", "1")
+        Assert.Contains("value=""V" & T & """", CallForm(Site, header, "SaveHeader", "VendorNumber", "V" & T))
         Dim text = Report("/Reports/SubsidizedProviderReport/Export", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1&Export=1")
         Assert.Contains(Fill("{Prov}" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "PROVIDER {T}").ToUpper(), text)
         Assert.Contains(Fill(vbTab & "032026" & vbTab & "P{T}" & vbTab).ToUpper(), text)

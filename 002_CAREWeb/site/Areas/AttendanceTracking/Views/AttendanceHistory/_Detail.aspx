@@ -41,3 +41,9 @@
     <input type="submit" value="Delete" />
 </form>
 <% End If %>
+<% If Not daily Then %>
+<form method="post" action="<%= Url.Action("DisplayReport", "AttendanceHistoryReport", New With {.Area = "Reports"}) %>" target="_blank">
+    <% For Each f In {"ChildID", "ProviderID", "StartDate", "StopDate"} %><input type="hidden" name="<%= f %>" value="<%= Html.AttributeEncode(Request(f)) %>" /><% Next %>
+    <input type="submit" value="Print attendance history" />
+</form>
+<% End If %>

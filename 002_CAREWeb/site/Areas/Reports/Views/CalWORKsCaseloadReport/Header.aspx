@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>CalWORKs Caseload Header <%= Html.Encode(ViewData("DivisionName")) %></h2>
     <p><%= Html.Encode(ViewData("ErrorSummary")) %></p>
-    <% Dim division = If(ViewData("DivisionID"), ViewContext.RouteData.Values("id")) %>
+    <% Dim division = If(ViewData("DivisionID"), If(ViewContext.RouteData.Values("id"), Request.QueryString("id"))) %>
     <form method="post" action="<%= Url.Action("SaveHeader", New With {.id = division}) %>">
         <input type="hidden" name="DivisionID" value="<%= Html.AttributeEncode(division) %>" />
         <% For Each name In "HeadquarteredCounty ServiceCounty AgencyName CalWORKsAnalyst VendorCode".Split(" "c) %>

@@ -2,4 +2,5 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Family Notice of Action</h2>
     <% Html.RenderPartial("ReportCriteria", "DisplayReport ID FirstPageOnly? isExcelExport*1:CSV") %>
+    <p><%= Html.ActionLink("Sign the notice last viewed", "SignatureCriteriaForm") %></p>
 </asp:Content>

@@ -2,4 +2,6 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Food Program Eligibility</h2>
     <% Html.RenderPartial("ReportCriteria", "DisplayReport DivisionID~0 ProviderID~0 ClassroomID~0 Year Month AgencyOwnedCenter=1:Agency_owned_centers|0:All ReportFormat=1:Standard|2:Extended SortBy=2:Child_ID|1:Child_name AgencyName_Report isExcelExport*1:Word|2:Excel") %>
+    <h3>Header</h3>
+    <% Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", "ModifyHeader"}, {"FormMethod", "get"}}) %>
 </asp:Content>

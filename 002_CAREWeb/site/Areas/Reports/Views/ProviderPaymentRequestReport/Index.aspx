@@ -6,5 +6,6 @@
     <h3>Count</h3>
     <% Html.RenderPartial("ReportCriteria", "Count" & fields) %>
     <h3>Count by provider</h3>
+    <p><%= Html.ActionLink("Count by provider page", "CountByProvider") %></p>
     <% Html.RenderPartial("ReportCriteria", "PrintCountByProviderReport" & fields) %>
 </asp:Content>

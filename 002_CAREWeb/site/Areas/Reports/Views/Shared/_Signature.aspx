@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Signature</h2>
     <%-- The signature image (base64) of the certificate or 9600 application, saved by the controller's SaveSignature. --%>
-    <form method="post" action="<%= Url.Action("SaveSignature") %>">
+    <form data-call method="post" action="<%= Url.Action("SaveSignature") %>">
     <input type="hidden" name="ReportID" value="<%= ViewData("ReportID") %>" />
     <p>Signed by <%= Html.Encode(ViewData("UserName")) %></p>
     <p><label for="Signature">Signature</label> <textarea id="Signature" name="Signature"></textarea></p>

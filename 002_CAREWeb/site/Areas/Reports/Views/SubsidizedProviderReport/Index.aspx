@@ -6,4 +6,6 @@
     <% Html.RenderPartial("ReportCriteria", action & " DivisionID ProgramGroupID ProgramID VoucherDateFrom VoucherDateTo ProviderTypeIDs@RequeryProviderTypes:pvType:ExcludeLicensedProvider:ExcludeLicensed DataSource=1:Current|2:Archive ExcludeLicensedProvider=true:Yes|false:No ExcludeMailingAddress? DisplayDirectorName? " &
                               If(action = "Export", "Export~1", "ShowCriteria? isExcelExport*1:Excel_landscape|2:Excel_portrait")) %>
     <% Next %>
+    <h3>Header (division ID)</h3>
+    <% Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", "ModifyHeader"}, {"FormMethod", "get"}}) %>
 </asp:Content>

@@ -484,9 +484,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
       Parameters.Add(New SqlParameter("@criUseMainAddress", DefaultIfEmpty(FixDataType(form("UseMainAddress"), SqlDbType.Int), 1)))
 
 
-      ' Only the children and schedule flags are passed to the report here.
+      ' The report's flags, under the names the family layout reads (as DisplayReport passes them).
+      AdditionalParameters.Add(New SqlParameter("_ShowCriteria", GetCheckboxValue(form("ShowCriteria"))))
       AdditionalParameters.Add(New SqlParameter("_ShowChildren", GetCheckboxValue(form("ShowChildren"))))
-      AdditionalParameters.Add(New SqlParameter("_ShowSchedule", GetCheckboxValue(form("ShowSchedules"))))
+      AdditionalParameters.Add(New SqlParameter("_ShowSchedules", GetCheckboxValue(form("ShowSchedules"))))
+      AdditionalParameters.Add(New SqlParameter("_SortByRank", GetCheckboxValue(form("SortByRank"))))
 
       ' Same format-to-layout mapping as DisplayReport: 2 gives family labels, 3 gives provider
       ' labels, and anything else gives the default report.
