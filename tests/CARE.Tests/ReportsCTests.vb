@@ -517,6 +517,18 @@ Public Class ReportsCTests
         AssertPdf(file, "Pat Fam" & T)
     End Sub
 
+    ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
+    <Fact>
+    Public Sub J160_ANewFamilysNoticeWithoutAFeePrints()
+        Dim family = System.Text.RegularExpressions.Regex.Match(Site.Post("/CaseManagement/Family/Create", "PrimaryFirstName", "Ann", "PrimaryLastName", "New" & T), "<h2>Family (\d+):").Groups(1).Value
+        Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", family, "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
+                  "NOAText", "Fresh " & T, "FamilyNOATypeID", "5")
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & family).ToString()
+        Dim file = CallForm(Site, Site.GetPage("/Reports/FamilyNOAReport"), "FamilyNOAReport/DisplayReport", "ID", noa)
+        Assert.Contains("%PDF", file)
+        Assert.Contains("Fresh " & T, file)
+    End Sub
+
     <Fact>
     Public Sub J160_BulkNoticesAndSignature()
         ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.

@@ -1767,7 +1767,7 @@ CREATE TYPE "rptcFamilyNOARow" AS ("CertStartDate" timestamp, "EffectiveDate" ti
     numeric, "FullTimeFee" numeric, "FeeRateTypeSpanish" text, "EligibleCPS" boolean, "EligibleCurrentAid" boolean, "EligibleRisk" boolean,
     "EligibleIncome" boolean, "EligibleHomeless" boolean, "NeedCPS" boolean, "NeedRisk" boolean, "NeedHousing" boolean, "NeedTraining" boolean,
     "NeedEmployment" boolean, "NeedIncapacitated" boolean, "NOAText" text, "AgencyName" text, "Specialist" text, "AgencyStreetAddress" text,
-    "AgencyCityState" text, "SpecialistPhone" text, "SpecialistExtension" text, "CertifiedMail" boolean, "FamilyFeeType" text, "FeeRateType" text,
+    "AgencyCityState" text, "SpecialistPhone" text, "SpecialistExtension" text, "CertifiedMail" boolean, "FamilyFeeType" smallint, "FeeRateType" text,
     "City" text, "ProgramType" text, "NOADate" timestamp, "AgencyCityStateZip" text, "SpecialistName" text, "AgencyPhone" text, "AgencyExtension"
     text, "Determination" boolean, "Recertification" boolean, "RecertDate" timestamp, "ReviewDate" timestamp, "NeedEffectiveDate" timestamp,
     "EligibilityEffectiveDate" timestamp, "Title5" boolean, "Title22" boolean, "EducationCode" boolean, "BoardPolicy" boolean, "FundingTerms" boolean,
@@ -1977,7 +1977,7 @@ LANGUAGE sql STABLE AS $$
            END, CASE WHEN r."BoardPolicy" THEN 'X' ELSE '' END, CASE WHEN r."FundingTerms" THEN 'X' ELSE '' END, CASE WHEN
            r."OtherJustification" THEN 'X' ELSE '' END, r."AppealsContact", r."AppealsContactExtension", r."OtherText", r."HoursText",
            r."OtherEffectiveDate", r."HoursEffectiveDate", r."FeeRateType", r."PartTimeFee", r."FullTimeFee", CASE WHEN
-           r."OtherChildCareReceipts" THEN 'X' ELSE '' END, r."FamFeesEffectiveDate", r."State", r."ZipCode", r."FamilyFeeType"
+           r."OtherChildCareReceipts" THEN 'X' ELSE '' END, r."FamFeesEffectiveDate", r."State", r."ZipCode", r."FamilyFeeType"::text
     FROM "rptcFamilyNOA"('srptFamilyNOA_MIRATIX', "criNOAID") r
 $$;
 
