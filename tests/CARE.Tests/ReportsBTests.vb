@@ -147,9 +147,19 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub J121_CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
-        Dim header = Report("/Reports/CD9608BReport/SaveHeader/1", "VendorNumber=V{T}&AgencyContact=Ann&TelephoneNumber=555-0199")
+        ' The division's header is opened from the report's page and saved with its form.
+        Dim header = CallForm(Site, CallForm(Site, Site.GetPage("/Reports/CD9608BReport"), "ModifyHeader", "id", "1"), "SaveHeader",
+                              "VendorNumber", "V" & T, "AgencyContact", "Ann", "TelephoneNumber", "555-0199")
         Assert.Contains("value=""V" & T & """", header)
         AssertPdf(Report("/Reports/CD9608BReport/DisplayReport", "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026"), "V{T}|555-0199")
+    End Sub
+
+    <Theory>
+    <InlineData("CDD801AReport", "VendorNumber")>
+    <InlineData("CW115Report", "ContactPerson")>
+    Public Sub J123_J137_TheHeaderIsEditedFromTheReportsPage(report As String, field As String)
+        CallForm(Site, CallForm(Site, Site.GetPage("/Reports/" & report), "ModifyHeader", "id", "1"), "SaveHeader", field, "H" & T)
+        Assert.Contains("value=""H" & T & """", CallForm(Site, Site.GetPage("/Reports/" & report), "ModifyHeader", "id", "1"))
     End Sub
 
     <Fact>

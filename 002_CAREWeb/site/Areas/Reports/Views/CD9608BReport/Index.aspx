@@ -4,5 +4,6 @@
     <% Html.RenderPartial("ReportCriteria", "DisplayReport DivisionID SpecialistID StartDate StopDate isExcelExport*1:Excel_landscape|2:Excel_portrait") %>
     <h3>Detail</h3>
     <% Html.RenderPartial("ReportCriteria", "DetailReport DivisionID SpecialistID StartDate StopDate isExcelExport*1:Excel") %>
-    <p>Header: /Reports/CD9608BReport/ModifyHeader/(division ID)</p>
+    <h3>Header (division ID)</h3>
+    <% Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", "ModifyHeader"}, {"FormMethod", "get"}}) %>
 </asp:Content>

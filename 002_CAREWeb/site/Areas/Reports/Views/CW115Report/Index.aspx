@@ -5,5 +5,6 @@
     <% Html.RenderPartial("ReportCriteria", "DisplayReport" & criteria & " isExcelExport*1:Excel_landscape|2:Excel_portrait") %>
     <h3>Detail listing</h3>
     <% Html.RenderPartial("ReportCriteria", "DetailListing" & criteria) %>
-    <p>Header: /Reports/CW115Report/ModifyHeader/(division ID)</p>
+    <h3>Header (division ID)</h3>
+    <% Html.RenderPartial("_ActionForm", Nothing, New ViewDataDictionary(ViewData) From {{"FormAction", "ModifyHeader"}, {"FormMethod", "get"}}) %>
 </asp:Content>
