@@ -10,5 +10,11 @@
            If ViewEngines.Engines.FindPartialView(ViewContext.Controller.ControllerContext, "_MoreFields").View IsNot Nothing Then Html.RenderPartial("_MoreFields") %>
         <input type="submit" value="Save" />
     </form>
+    <% ' The record's history (the controller's ViewUpdateActivity, by the record's ID, as Show finds it), opened here.
+       Dim key = If(Model Is Nothing, Nothing, If(Model.GetType().GetProperty("ID"), Model.GetType().GetProperties().FirstOrDefault(Function(p) p.Name.EndsWith("ID"))))
+       Dim id = If(key Is Nothing, Nothing, key.GetValue(Model, Nothing)) %>
+    <% If id IsNot Nothing AndAlso Not TypeOf id Is String AndAlso id.ToString() <> "0" AndAlso ViewContext.Controller.GetType().GetMethod("ViewUpdateActivity") IsNot Nothing Then %>
+    <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = id}) %>"><input type="submit" value="History" /></form>
+    <% End If %>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>

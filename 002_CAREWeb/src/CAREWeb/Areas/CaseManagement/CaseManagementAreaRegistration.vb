@@ -48,8 +48,9 @@ Namespace CAREWeb.Areas.CaseManagement
                             New With {.action = "Reminders_Provider", .controller = "Home", .Page = 1})
             context.MapRoute("CaseManagementSMSReminders", "CaseManagement/Reminders_SMS/{Page}",
                             New With {.action = "Reminders_SMS", .controller = "Home", .Page = 1})
-            context.MapRoute("CaseManagementAddFavorite", "CaseManagement/AddFavorite/{ReportName}", New With {.Action = "AddFavorite", .controller = "Home"})
-            context.MapRoute("CaseManagementRemoveFavorite", "CaseManagement/RemoveFavorite/{ReportName}", New With {.Action = "RemoveFavorite", .controller = "Home"})
+            ' A report's name may hold a slash (Evening/Weekend Schedules): the rest of the address is the name.
+            context.MapRoute("CaseManagementAddFavorite", "CaseManagement/AddFavorite/{*ReportName}", New With {.Action = "AddFavorite", .controller = "Home"})
+            context.MapRoute("CaseManagementRemoveFavorite", "CaseManagement/RemoveFavorite/{*ReportName}", New With {.Action = "RemoveFavorite", .controller = "Home"})
             context.MapRoute("CaseManagementHomeDefault", "CaseManagement/Home", New With {.Action = "Home", .controller = "Home"})
 
             context.MapRoute("AboutCARE", "CaseManagement/About", New With {.Action = "About", .controller = "Home"})

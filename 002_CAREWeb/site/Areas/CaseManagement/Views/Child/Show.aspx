@@ -8,4 +8,5 @@
     <input type="submit" value="Save" />
 </form>
 <form method="post" action="<%= Url.Action("Delete", "Child", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+<form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
 </asp:Content>

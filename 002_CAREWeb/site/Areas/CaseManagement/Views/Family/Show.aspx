@@ -15,6 +15,7 @@
     <form method="post" action="<%= Url.Action("Delete", "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>">
         <input type="submit" value="Delete family" />
     </form>
+    <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
     <%-- The family's application and notice forms, opened here. --%>
     <% For Each f In {"MELRATIA9600", "EssentialWorkerApplication", "NineDataElements", "PersonalRights", "FoodProgramApplication"} %>
     <form data-call method="get" action="<%= Url.Action(f, "Family", New With {.Area = "CaseManagement", .id = Model.ID}) %>"><input type="submit" value="<%= f %>" /></form>

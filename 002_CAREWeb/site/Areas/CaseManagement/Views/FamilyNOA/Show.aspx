@@ -9,6 +9,7 @@
         <input type="submit" value="Save" />
     </form>
     <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
     <%-- Its schedules (ScheduleSelector, by the notice's type), its ST1-09 referrals, and the action form of each action it
          is checked for where DisplayActionForm has one: for type 0 under the agency's ZENROVEX format, for types 2 and 4
          under its DALLAFEN format, those actions below ("type/format"); no other type or format has a form. --%>

@@ -1,7 +1,18 @@
 <%@ Page Title="Dashboard" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Dashboard</h2>
-    <% Dim recordType As String = If(Session("DashboardRecordType"), "families") %>
+    <% Dim recordType As String = If(Session("DashboardRecordType"), "families")
+       ' A paged list's next page (its navigation action, opened in place) where it has one.
+       Dim NextPage As Func(Of Object, String) = Function(list)
+           If list Is Nothing OrElse Not list.HasNextPage OrElse Not ViewContext.Controller.GetType().GetMethods().Any(Function(m) m.Name = CStr(list.NavigationAction)) Then Return ""
+           Dim values = New RouteValueDictionary(list.NavigationRouteValues)
+           values("Page") = list.PageIndex + 1
+           Return "<form data-call method=""get"" action=""" & Html.AttributeEncode(Url.Action(CStr(list.NavigationAction), CStr(list.NavigationController), values)) & """><input type=""submit"" value=""Next page"" /></form>"
+       End Function %>
+    <%-- About CARE, the E-List import and the CARE records import/export, opened here. --%>
+    <% For Each f In {New With {.Route = "AboutCARE", .Label = "About CARE"}, New With {.Route = "ImportE-List", .Label = "E-List import"}, New With {.Route = "ImportExportCAREData", .Label = "CARE records import/export"}} %>
+    <form data-call method="get" action="<%= Url.RouteUrl(f.Route) %>" style="display:inline"><input type="submit" value="<%= f.Label %>" /></form>
+    <% Next %>
     <p>
         <a href="<%= Url.RouteUrl("CaseManagementHome", New With {.RecordType = "families"}) %>">Families</a> |
         <a href="<%= Url.RouteUrl("CaseManagementHome", New With {.RecordType = "children"}) %>">Children</a> |
@@ -39,27 +50,33 @@
 
     <% If ViewData("families") IsNot Nothing Then %>
     <table>
-        <tr><th>ID</th><th>Name</th><th>Case number</th><th>City</th></tr>
+        <tr><th>ID</th><th>Name</th><th>Case number</th><th>City</th><th></th></tr>
         <% For Each f As CAREData.SearchFamilyResultNew In ViewData("families") %>
-        <tr><td><%= f.ID %></td><td><%= Html.Encode(f.PrimaryLastName & ", " & f.PrimaryFirstName) %></td><td><%= Html.Encode(f.CaseNumber) %></td><td><%= Html.Encode(f.City) %></td></tr>
+        <tr><td><%= f.ID %></td><td><%= Html.Encode(f.PrimaryLastName & ", " & f.PrimaryFirstName) %></td><td><%= Html.Encode(f.CaseNumber) %></td><td><%= Html.Encode(f.City) %></td>
+            <td><form data-call method="get" action="<%= Url.Action("ReturnFamilyDetail", New With {.FamilyID = f.ID}) %>"><input type="submit" value="Details" /></form></td></tr>
         <% Next %>
     </table>
+    <%= NextPage(ViewData("families")) %>
     <% End If %>
     <% If ViewData("children") IsNot Nothing Then %>
     <table>
-        <tr><th>ID</th><th>Name</th><th>Case number</th><th>Birth date</th></tr>
+        <tr><th>ID</th><th>Name</th><th>Case number</th><th>Birth date</th><th></th></tr>
         <% For Each c As CAREData.SearchChildResult In ViewData("children") %>
-        <tr><td><%= c.ID %></td><td><%= Html.Encode(c.LastName & ", " & c.FirstName) %></td><td><%= Html.Encode(c.CaseNumber) %></td><td><%= Html.Encode(c.BirthDate) %></td></tr>
+        <tr><td><%= c.ID %></td><td><%= Html.Encode(c.LastName & ", " & c.FirstName) %></td><td><%= Html.Encode(c.CaseNumber) %></td><td><%= Html.Encode(c.BirthDate) %></td>
+            <td><form data-call method="get" action="<%= Url.Action("ReturnChildDetail", New With {.ChildID = c.ID}) %>"><input type="submit" value="Details" /></form></td></tr>
         <% Next %>
     </table>
+    <%= NextPage(ViewData("children")) %>
     <% End If %>
     <% If ViewData("providers") IsNot Nothing Then %>
     <table>
-        <tr><th>ID</th><th>Name</th><th>City</th></tr>
+        <tr><th>ID</th><th>Name</th><th>City</th><th></th></tr>
         <% For Each p As CAREData.SearchProviderResult In ViewData("providers") %>
-        <tr><td><%= p.ID %></td><td><%= Html.Encode(p.Name) %></td><td><%= Html.Encode(p.City) %></td></tr>
+        <tr><td><%= p.ID %></td><td><%= Html.Encode(p.Name) %></td><td><%= Html.Encode(p.City) %></td>
+            <td><form data-call method="get" action="<%= Url.Action("ReturnProviderDetail", New With {.ProviderID = p.ID}) %>"><input type="submit" value="Details" /></form></td></tr>
         <% Next %>
     </table>
+    <%= NextPage(ViewData("providers")) %>
     <% End If %>
 
     <h3>Reminders</h3>
@@ -73,6 +90,7 @@
         <li><%= Html.Encode(item.NotificationType) %>: <%= Html.Encode(item.Description) %></li>
         <% Next %>
     </ul>
+    <%= NextPage(list) %>
     <% i += 1 %>
     <% Next %>
     <% End If %>
@@ -82,11 +100,5 @@
     <% Next %>
 
     <h3>Favorite reports</h3>
-    <ul>
-        <% If ViewData("ReportFavorites") IsNot Nothing Then %>
-        <% For Each name As String In ViewData("ReportFavorites") %>
-        <li><%= Html.Encode(name) %></li>
-        <% Next %>
-        <% End If %>
-    </ul>
+    <% Html.RenderPartial("_Reports_Favorites") %>
 </asp:Content>

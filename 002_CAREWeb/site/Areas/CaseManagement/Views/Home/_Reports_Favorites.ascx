@@ -1,8 +1,9 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<ul id="reportfavorites">
+<%-- The user's favorite reports (the dashboard's list; AddFavorite's and RemoveFavorite's answer), each removed in place. --%>
+<table id="reportfavorites">
 <% If ViewData("ReportFavorites") IsNot Nothing Then
        For Each name As String In ViewData("ReportFavorites") %>
-    <li><%= Html.Encode(name) %> <a href="<%= Url.RouteUrl("CaseManagementRemoveFavorite", New With {.ReportName = name}) %>">remove</a></li>
+    <tr><td><%= Html.Encode(name) %></td><td><form data-call method="get" action="<%= Url.RouteUrl("CaseManagementRemoveFavorite", New With {.ReportName = name}) %>"><input type="submit" value="Remove" /></form></td></tr>
 <%     Next
    End If %>
-</ul>
+</table>

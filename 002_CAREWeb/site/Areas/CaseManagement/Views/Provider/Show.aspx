@@ -6,4 +6,5 @@
     <input type="submit" value="Save" />
 </form>
 <form data-call method="post" action="<%= Url.Action("Delete", "Provider", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+<form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
 </asp:Content>

@@ -10,6 +10,7 @@
     <input type="submit" value="Save" />
 </form>
 <form data-call method="post" action="<%= Url.Action("Delete", "Schedule", New With {.id = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+<form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
 <p><%= Html.ActionLink("Details", "Details", "Schedule", New With {.id = Model.ID}, Nothing) %></p>
 <form data-call method="get" action="<%= Url.Action("CopyScheduleCriteria", "Schedule", New With {.id = CType(Nothing, Object), .ScheduleID = Model.ID, .OldSchedProviderID = Model.ProviderID, .OldSchedProviderName = If(Model.Provider Is Nothing, "", Model.Provider.Name), .OldSchedProviderTypeID = If(Model.Provider Is Nothing, Nothing, Model.Provider.ProviderTypeID), .OldSchedClassroomID = Model.ClassroomID}) %>"><input type="submit" value="Copy the schedule" /></form>
 <form data-call method="get" action="<%= Url.Action("NOATemplateSelection", "Schedule", New With {.id = CType(Nothing, Object), .ChildID = Model.ChildID}) %>">
