@@ -215,7 +215,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""isDuplicate"":false", PageCalls.CallCheck(Site, page, "/Provider/General/", "CheckForDuplicateTaxID", "TaxID", taxID & "1"))
     End Sub
 
-    ''' <summary>The provider's tabs call their jobs' actions in place, each form as its tab gives it (J056-J065).</summary>
+    ''' <summary>The provider's tabs call their jobs' actions in place, each form as its tab gives it (J056-J065); its page, the record's history.</summary>
     <Theory>
     <InlineData("Contact", "CellPhoneContacts", "{""result"":false}")>
     <InlineData("Children", "Children_Detail", "<th>Child</th>")>
@@ -223,6 +223,7 @@ Public Class ChildProviderScreenTests
     <InlineData("DirectDeposit", "ListSummaryContent", "<th style=""width:"">EFTNotification No</th>")>
     <InlineData("NonOperationalDays", "CopyHolidaysPreview", "name=""Startdate""")>
     <InlineData("PaymentAlert", "ProviderPaymentAlert/ListContentBySearchDates", "<th style=""width:"">Start Date</th>")>
+    <InlineData("Show", "ViewUpdateActivity", "<th>Entered by</th><td>System Administrator</td>")>
     Public Sub ProviderTabsCallTheirActionsInPlace(tab As String, part As String, expected As String)
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Assert.Contains(expected, PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/" & tab & "/" & providerID), part))

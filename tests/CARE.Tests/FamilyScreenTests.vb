@@ -275,6 +275,39 @@ Public Class FamilyScreenTests
         End Try
     End Sub
 
+    ''' <summary>J049: the dashboard opens the imports in place: an E-List file whose family is in CARE is flagged by
+    ''' the import's check, one of a new family imported; the CARE records export returns the families. Its search results' next
+    ''' page and a family's details open in place; a report's page adds it to the favorites, which the dashboard removes.</summary>
+    <Fact>
+    Public Sub DashboardOpensItsToolsPagesDetailsAndFavoritesInPlace()
+        Dim name = "Dash" & TestData.UniqueText(), dashboard = Site.GetPage("/CaseManagement/Home/families")
+        Dim eList = PageCalls.CallForm(Site, dashboard, "/CaseManagement/ImportEListRecord")
+        Dim check = Regex.Match(eList, "data-checks='\[\{""url"":""([^""]+)""").Groups(1).Value, import = Regex.Match(eList, "action=""([^""]*UpdateImportEListRecord)""").Groups(1).Value
+        Dim file = Function(last As String)
+                       Dim f = Enumerable.Repeat("", 46).ToArray()
+                       f(0) = "F" : f(2) = "1 Main St" : f(3) = "Ann" : f(4) = last
+                       For Each i In {25, 26, 27, 29, 31} : f(i) = "False" : Next
+                       Return String.Join(vbTab, f) & vbCrLf & String.Join(vbTab, {"C", "", "", "Kid", last, "02/03/2020", "False", "", "False", "False", "False", "False", "", "", ""}) & vbCrLf
+                   End Function
+        Dim known = AddFamily(name)
+        Assert.Contains("""familyIDs"":""" & known & """", PostFile(check, "FileLocation", file(name), "DivisionID", "1"))
+        Assert.Contains("Imported family", PostFile(import, "FileLocation", file(name & "E"), "DivisionID", "1"))
+        Dim imported = CInt(Sql("SELECT ""FamilyID"" FROM ""tblFamily"" WHERE ""PrimaryLastName"" = '" & name & "E'"))
+        Assert.Contains("Stop date must be on or after start date.", PageCalls.CallForm(Site, dashboard, "/CaseManagement/ImportExportCARERecords"))
+        Assert.Contains("HF1," & imported & ",", Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", "1", "ProgramGroupID", "0", "StartDate", "", "StopDate", ""))
+        For i = 1 To 20
+            AddFamily(name & "P" & i)
+        Next
+        Dim results = Site.Post("/CaseManagement/Home/families", "search", "true", "FamilySearchQuery", name, "FamilyFilter_LimitToUser", "false", "FamilyFilter_FamilyName", "true,false", "FamilyFilter_TermShow", "2")
+        Assert.Equal(2, Regex.Matches(PageCalls.CallForm(Site, results, "/CaseManagement/DashboardPage/families/2"), "<tr><td>\d+</td>").Count)
+        Assert.Contains(">Kid " & name & "E</a>", PageCalls.CallForm(Site, results, "/ReturnFamilyDetail/" & imported))
+        Site.Post("/CaseManagement/Home/families", "search", "true", "FamilySearchQuery", "", "FamilyFilter_LimitToUser", "true,false")
+        Assert.Contains("Evening/Weekend Schedules", PageCalls.CallForm(Site, Site.GetPage("/Reports/EveningWeekendSchedulesReport"), "/CaseManagement/AddFavorite/"))
+        Dim favorites = Site.GetPage("/CaseManagement/Home/families")
+        Assert.Contains("<td>Evening/Weekend Schedules</td>", favorites)
+        Assert.DoesNotContain("Evening/Weekend Schedules", PageCalls.CallForm(Site, favorites, "/CaseManagement/RemoveFavorite/Evening/Weekend"))
+    End Sub
+
     ''' <summary>J035/J034: a notice's page offers its schedules (by the notice's type) and the action form of each action it is
     ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
     <Fact>
