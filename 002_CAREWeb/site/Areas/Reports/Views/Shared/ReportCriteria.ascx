@@ -35,7 +35,8 @@
 <% For Each b In parts.Where(Function(p) p.StartsWith(">")) %>
     <input type="submit" formaction="<%= Url.Action(b.Substring(1).Split(":"c)(0)) %>" value="<%= b.Split(":"c)(1).Replace("_", " ") %>" /><% Next %>
 </form>
-<% ' The report added to the user's favorites (listed on the dashboard), by its name in the reports menu.
+<% ' The report added to the user's favorites (listed on the dashboard), by its name in the reports menu, under the page's first form.
    Dim own = Url.Action("Index"), all = TryCast(Session("AllReports"), Global.CAREWeb.UtilityClasses.ReportCategoryGroup)
    Dim report = If(all Is Nothing, Nothing, all.Reports.FirstOrDefault(Function(r) r.URL = own)) %>
-<% If report IsNot Nothing Then %><form data-call method="get" action="<%= Url.RouteUrl("CaseManagementAddFavorite", New With {.ReportName = report.Name}) %>"><input type="submit" value="Add to favorites" /></form><% End If %>
+<% If report IsNot Nothing AndAlso Context.Items("Favorite") Is Nothing Then
+       Context.Items("Favorite") = True %><form data-call method="get" action="<%= Url.RouteUrl("CaseManagementAddFavorite", New With {.ReportName = report.Name}) %>"><input type="submit" value="Add to favorites" /></form><% End If %>
