@@ -337,6 +337,19 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal(0D, d.Balance())
     End Sub
 
+    ''' <summary>J083: a line added to the history asks its transaction type, which the ledger's key requires, and is stored under it.</summary>
+    <Fact>
+    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionType()
+        Dim d As New AttendanceFeeData
+        Dim add = Site.GetPage("/FamilyFee/FamilyFeeHistory/Add?familyID=" & d.FamilyID)
+        Assert.Contains("name=""TransactionTypeID""", add)
+        Dim feeType = AttendanceFeeData.Scalar("SELECT ""TransactionTypeID"" FROM ""tlkpTransactionType"" WHERE ""TransactionTypeCode"" = '01'").ToString()
+        Dim careTime = AttendanceFeeData.Scalar("SELECT min(""CareTimeID"") FROM ""tlkpCareTime""").ToString()
+        PageCalls.CallForm(Site, add, "/Create", "ChildID", d.ChildID.ToString(), "ProgramID", d.ProgramID.ToString(), "ProviderID", d.ProviderID.ToString(), "StartDate", "03/01/2025",
+                           "StopDate", "03/31/2025", "CareTimeID", careTime, "RateTypeID", "2", "Rate", "4", "Units", "21", "Total", "84", "TransactionTypeID", feeType)
+        Assert.Equal(84D, d.Balance())
+    End Sub
+
     <Fact>
     Public Sub J084_ProjectedFeesListOverADateRange()
         Dim d As New AttendanceFeeData

@@ -8,6 +8,8 @@
         <% For Each f In {"ChildID", "ProgramID", "ProviderID", "StartDate", "StopDate", "CareTimeID", "RateTypeID", "Rate", "Units", "Total"} %>
         <label><%= f %> <input name="<%= f %>" value="<%= Request(f) %>" /></label>
         <% Next %>
+        <% ' A ledger line (the history's) is of one of the transaction types, which Create binds and the repository leaves as given.
+           If TypeOf Model Is CAREData.FamilyFeeHistoryItem Then %><label>TransactionTypeID <input name="TransactionTypeID" value="<%= Request("TransactionTypeID") %>" data-required="data-required" /></label><% End If %>
         <input type="submit" value="Add" />
     </form>
 </asp:Content>
