@@ -411,7 +411,7 @@ Public Class ValidateRMR
         ' A missing percent is treated as 0 in the band comparisons.
         varEveningWeekendPercent = Utilities.DefaultIfEmpty(varEveningWeekendPercent, 0)
 
-        dteMaxEffDate = _CAREDataRepository.Entities.RMRMultipliers.Where(Function(e) e.EffectiveDate <= dteEffectiveDate).Max(Function(e) e.EffectiveDate)
+        dteMaxEffDate = _CAREDataRepository.Entities.RMRMultipliers.Where(Function(e) e.EffectiveDate <= dteEffectiveDate).Max(Function(e) CType(e.EffectiveDate, Date?))
         booExempt = _CAREDataRepository.Entities.ProviderTypes.First(Function(pt) pt.ID = intProviderTypeID).Exempt
 
 

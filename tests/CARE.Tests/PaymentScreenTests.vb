@@ -83,6 +83,27 @@ Public Class PaymentScreenTests
         Assert.Contains("""RMRMsg"":""The ", answer)
     End Sub
 
+    ''' <summary>J088: where no RMR multiplier is in force for the period (none set up before it), a new line's RMR check takes the
+    ''' multiplier as 1 and passes a rate within the RMR, and the line is saved.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntrySavesANewLineWhereNoRMRMultiplierIsInForce()
+        Dim c = PaymentCase.Create()
+        ' A market rate of 45 a full-time day from 2025, before the multipliers (the tests' start in 2026), for each bracket of the child's age.
+        PaymentCase.Scalar($"INSERT INTO ""tlkpRegionalMarketRate"" (""RMRDescriptionID"", ""EffectiveDate"", ""ProviderTypeID"", ""AgeBracketID"", ""CareTimeID"", ""RateTypeID"", ""Rate"")
+            SELECT d.""RMRDescriptionID"", '2025-01-01', t.""ProviderTypeID"", b.""AgeBracketId"", c.""CareTimeID"", r.""RateTypeID"", 45
+            FROM ""tlkpRMRDescription"" d, ""tlkpProviderType"" t, ""tlkpAgeBracket"" b, ""tlkpCareTime"" c, ""tlkpRateType"" r
+            WHERE d.""RMRDescription"" = 'T{c.Tag}' AND t.""ProviderType"" = 'T{c.Tag}' AND b.""MinAge"" < 3 AND b.""MaxAge"" > 2 AND c.""CareTime"" = 'Full time' AND r.""RateType"" = 'Daily'")
+        Dim newLine = Attribute(Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"), "<form data-call method=""get"" action=""([^""]*NewDetail)""")
+        Dim line = Site.GetPage(newLine & $"?View=0&ChildID={c.Child}&ProviderID={c.Provider}&StartDate=10/1/2025&StopDate=10/31/2025")
+        Dim ids = PaymentCase.Scalar($"SELECT concat_ws(',', t.""PaymentTypeID"", r.""RateTypeID"", c.""CareTimeID"") FROM ""tlkpPaymentType"" t, ""tlkpRateType"" r, ""tlkpCareTime"" c
+            WHERE t.""PaymentType"" = 'T{c.Tag}' AND r.""RateType"" = 'Daily' AND c.""CareTime"" = 'Full time'").ToString().Split(","c)
+        Dim entry = {"ProgramID", c.Program, "PaymentTypeID", ids(0), "RateTypeID", ids(1), "CareTimeID", ids(2), "Rate", "40", "Units", "3"}
+        Dim rmr = Attribute(Attribute(line, "data-checks=""([^""]*)"""), """url"":""([^""]*ValidateRMR)""")
+        Assert.Contains("""RMRValid"":""True""", Site.Post(rmr, {"ChildID", c.Child, "ProviderID", c.Provider, "StartDate", "10/1/2025", "StopDate", "10/31/2025", "EveningWeekendPercent", "0"}.Concat(entry).ToArray()))
+        Assert.DoesNotContain("""result"":0", PageCalls.CallForm(Site, line, "/CreateDetail", entry))
+        Assert.Equal(120D, CDec(PaymentCase.Scalar($"SELECT sum(""Total"") FROM ""tblTimeSheetResult"" WHERE ""ChildID"" = {c.Child}")))
+    End Sub
+
     <Fact>
     Public Sub FixedPaymentEntryCalculatesAndSubmitsAMonthlyPayment()
         Dim c = PaymentCase.Create()
