@@ -561,8 +561,9 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('RequestForDocumentationFormat', '0'), ('EnableNOAFamilyFeeProjection', '0'), ('EnableCDSSNOAFamilyFeeProjection', '0'),
         ('FamilyNOADefaultNOAType', '1')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
-INSERT INTO "tlkpProperty" ("PropertyType", "PropertyName", "PropertyAlias")
-    SELECT 1, 'DefaultValue', 'DefaultValue' WHERE NOT EXISTS (SELECT 1 FROM "tlkpProperty" WHERE "PropertyName" = 'DefaultValue');
+-- DefaultValue is property 5: the custom properties screen (Create/Update) reads property 5's value from the editor of its control.
+INSERT INTO "tlkpProperty" ("PropertyID", "PropertyType", "PropertyName", "PropertyAlias")
+    SELECT 5, 1, 'DefaultValue', 'DefaultValue' WHERE NOT EXISTS (SELECT 1 FROM "tlkpProperty" WHERE "PropertyName" = 'DefaultValue');
 INSERT INTO "tlkpObject" ("ObjectTypeID", "ObjectName", "ObjectAlias", "CARENETObjectName")
     SELECT 1, 'frmFamilyNOAEdit', 'Family NOA', 'frmFamilyNOAEdit' WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" WHERE "ObjectName" = 'frmFamilyNOAEdit');
 INSERT INTO "tlkpObjectControl" ("ObjectID", "ControlName", "ControlAlias", "CARENETControlName")

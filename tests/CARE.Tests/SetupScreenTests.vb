@@ -411,6 +411,24 @@ Public Class SetupScreenTests
         Assert.Contains("<td>Break " & tag & "</td>", information)
     End Sub
 
+    ''' <summary>J325: a vacation's Delete in its track's Information deletes that vacation, not the track of its number.</summary>
+    <Fact>
+    Public Sub AVacationDeletedFromItsTrackInformationLeavesTheTracks()
+        Dim tag = TestData.UniqueText()
+        Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
+        Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
+        Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
+        Dim track = AttendanceFeeData.Scalar("SELECT min(""SchoolTrackID"") FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0", CInt(school)).ToString()
+        Site.Post("/Setup/SchoolTrackVacation/Create?parentId=" & track, "SchoolTrackID", track, "Name", "Break " & tag, "StartDate", "03/01/2026", "StopDate", "03/05/2026")
+        Dim vacation = AttendanceFeeData.Scalar("SELECT ""SchoolTrackVacationID"" FROM ""tlkpSchoolTrackVacation"" WHERE ""SchoolTrackID"" = @p0", CInt(track)).ToString()
+        Dim information = SendForm(Site.GetPage("/Setup/SchoolTrack?parentId=" & school), "SchoolTrack/Information", True, "id", track)
+        Dim delete = Regex.Match(information, "<form data-call method=""post"" action=""(/Setup/\w+/Delete/" & vacation & "[^""]*)""").Groups(1).Value
+        Assert.Equal("/Setup/SchoolTrackVacation/Delete/" & vacation & "?parentId=" & track, delete)
+        Assert.Contains("successfully deleted", Site.Post(delete))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpSchoolTrackVacation"" WHERE ""SchoolTrackVacationID"" = @p0", CInt(vacation))))
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpSchoolTrack"" WHERE ""SchoolTrackID"" = @p0", CInt(track))))
+    End Sub
+
     ''' <summary>J265: a document category that a family document files under is refused (the database's key).</summary>
     <Fact>
     Public Sub ADocumentCategoryInUseIsRefused()

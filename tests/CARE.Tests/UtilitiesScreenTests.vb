@@ -318,6 +318,22 @@ Public Class UtilitiesScreenTests
         Assert.Contains("Shown label", Site.GetPage(all))
     End Sub
 
+    ''' <summary>J343: the notice's seeded "print first page only" default (DefaultValue, property 5) is saved from its True/false list.</summary>
+    <Fact>
+    Public Sub TheFirstPageOnlyDefaultIsSavedFromItsTrueFalseList()
+        Dim controlID = Sql("SELECT ""ObjectControlID"" FROM ""tlkpObjectControl"" WHERE ""CARENETControlName"" = 'PrintFirstPageOnly'").ToString()
+        Dim edit = Site.GetPage(Regex.Match(Site.GetPage("/Utilities/CustomProperties/List?objectControlID=" & controlID), "<a href=""([^""]+/Edit/\d+)"">Edit</a>").Groups(1).Value)
+        Dim action = Regex.Match(edit, "<form method=""post"" action=""([^""]+)"">").Groups(1).Value
+        Dim propertyID = Regex.Match(edit, "<option value=""(\d+)"" selected=""selected"">DefaultValue</option>").Groups(1).Value
+        Dim Save = Function(choice As String) Site.Post(action, "PropertyID", propertyID, "PropertyValue", "False", "PropertyValue", choice, "PropertyValue", "", "PropertyValue", "",
+                                                      "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "")
+        Try
+            Assert.Contains("DefaultValue = True", Save("True"))
+        Finally
+            Save("False")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub FamiliesMoveFromOneSpecialistToAnother()
         Dim familyID = NewFamily(Nothing, 1)
