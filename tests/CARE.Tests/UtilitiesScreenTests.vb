@@ -318,6 +318,20 @@ Public Class UtilitiesScreenTests
         Assert.Contains("Shown label", Site.GetPage(all))
     End Sub
 
+    ''' <summary>J343: each property's Add form names as its value (the rule's field) the input that Create reads for it: Visible's its True/false list, its text box left empty.</summary>
+    <Fact>
+    Public Sub EachPropertysAddFormChecksTheInputItsValueComesFrom()
+        Dim controlName = "Control" & TestData.UniqueText()
+        Dim controlID = Sql("INSERT INTO ""tlkpObjectControl"" (""ObjectID"", ""ControlName"", ""ControlAlias"", ""CARENETControlName"") " &
+                            "SELECT ""ObjectID"", @p0, @p0, @p0 FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'ChildForm' RETURNING ""ObjectControlID""", controlName).ToString()
+        Dim add = Site.GetPage(Regex.Match(Site.GetPage("/Utilities/CustomProperties/List?objectControlID=" & controlID), "<a href=""([^""]+/Add)"">").Groups(1).Value)
+        Dim visible = Regex.Match(add, "<form method=""post"" action=""([^""]+)"">(?:(?!</form>).)*<option value=""(\d+)"">Visible</option>((?:(?!</form>).)*)</form>", RegexOptions.Singleline)
+        Assert.Contains("<input type=""text"" name=""PropertyValue"" value="""" /></label>", visible.Groups(3).Value)
+        Assert.Contains("<select id=""Value"" name=""PropertyValue"">", visible.Groups(3).Value)
+        Assert.Contains("Visible = True", Site.Post(visible.Groups(1).Value, "PropertyID", visible.Groups(2).Value, "PropertyValue", "", "PropertyValue", "True", "PropertyValue", "",
+                                                    "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", ""))
+    End Sub
+
     ''' <summary>J343: the notice's seeded "print first page only" default (DefaultValue, property 5) is saved from its True/false list.</summary>
     <Fact>
     Public Sub TheFirstPageOnlyDefaultIsSavedFromItsTrueFalseList()
