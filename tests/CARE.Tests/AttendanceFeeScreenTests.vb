@@ -133,6 +133,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""unexcusedIsValid"":""False""", Site.Post(check.Groups(1).Value, "childID", d.ChildID, "AbsenceTypeID", up, "AbsenceDate", check.Groups(3).Value, "View", "1"))
         Dim day = check.Groups(2).Value
         Assert.Contains($"<input form=""attendance"" name=""TimeIn_{day}_1_Add""", Site.GetPage(Fill(grid, "DetailNew") & "?attendanceID=" & day))
+        Assert.Contains($"<input form=""attendance"" name=""TimeIn_{day}_2_Add""", Site.Post(Fill(grid, "DetailLine"), "attendanceID", day, "counter", "2"))
     End Sub
 
     <Fact>

@@ -771,7 +771,7 @@ Public Class ChildProviderScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Provider/PaymentAlert/" & providerID), child = {"childID", childID.ToString(), "startDate", "01/15/2027", "stopDate", "02/28/2027"}
         Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", PageCalls.CallForm(Site, tab, "AddAlert", child))
         Site.Post(path & "Create", "ProviderID", providerID.ToString(), "ChildID", childID.ToString(), "StartDate", "01/01/2027", "StopDate", "01/31/2027", "Description", text)
-        Assert.Contains(text, Site.GetPage(path & "ListAlert?" & who))
+        Assert.Contains(text, PageCalls.CallButton(Site, tab, "AddAlert", "ListAlert", child))
         Assert.Contains(text, PageCalls.CallButton(Site, tab, "AddAlert", "ListContentAlert", child))
         Assert.Contains(text, PageCalls.CallButton(Site, tab, "AddAlert", "ProviderPaymentRMRAlert/ListContentBySearchDates", child))
         Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))

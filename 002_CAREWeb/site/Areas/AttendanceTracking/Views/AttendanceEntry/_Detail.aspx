@@ -71,6 +71,8 @@
 <form id="dayHelpers">
     <label>New line for <select name="attendanceID"><option value=""></option><% For Each a In Model %><option value="<%= a.Attendance.ID %>"><%= a.Attendance.AttendanceDate.ToString("MM/dd/yyyy") %></option><% Next %></select></label>
     <table><tbody data-fill="<%= Url.Action("DetailNew") %>" data-get data-on="attendanceID"></tbody></table>
+    <label>A further new line of that day, its number <input type="text" name="counter" /></label>
+    <table><tbody data-fill="<%= Url.Action("DetailLine") %>" data-on="counter"></tbody></table>
     <input type="hidden" name="providerID" value="<%= Request("ProviderID") %>" />
     <label>Absence type <select name="absenceTypeID"><%= Options(CType(ViewData("AbsenceTypes"), IEnumerable(Of Object)), Nothing) %></select></label>
     <span data-fill="<%= Url.Action("AbsenceEnableAttendance") %>" data-get data-on="absenceTypeID"></span>

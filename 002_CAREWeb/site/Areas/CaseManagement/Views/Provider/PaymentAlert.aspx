@@ -10,6 +10,7 @@
 <form method="get" action="<%= Url.Action("AddAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>"><%= Html.Hidden("providerID", Model.ID) %>
     <label>Child ID <input type="text" name="childID" /></label> <label>From <input type="text" name="startDate" /></label> <label>to <input type="text" name="stopDate" /></label>
     <input type="submit" value="Add an RMR alert for the child" />
+    <button type="submit" formaction="<%= Url.Action("ListAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">The child's RMR alerts page</button>
     <button type="submit" data-call formaction="<%= Url.Action("ListContentAlert", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">The child's RMR alerts</button>
     <button type="submit" data-call formaction="<%= Url.Action("ListContentBySearchDates", "ProviderPaymentRMRAlert", New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">RMR alerts by dates</button>
 </form>
