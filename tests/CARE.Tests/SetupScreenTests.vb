@@ -16,13 +16,13 @@ Public Class SetupScreenTests
 
     <Theory>
     <InlineData("AbsenceType")>
-    <InlineData("AccountCode")>
+    <InlineData("AccountCode", Nothing, Nothing, "Program Provider")>
     <InlineData("AgeBracket")>
     <InlineData("AgeGroup")>
     <InlineData("BankAccount")>
     <InlineData("AttendanceSheetStatus")>
     <InlineData("AttendanceSheetStatusGroup")>
-    <InlineData("AttendanceSheetStatusGroupProgram", "AttendanceSheetStatusGroup")>
+    <InlineData("AttendanceSheetStatusGroupProgram", "AttendanceSheetStatusGroup", Nothing, "Program")>
     <InlineData("AttendanceSheetText")>
     <InlineData("BillingCategory")>
     <InlineData("CareTime")>
@@ -44,14 +44,14 @@ Public Class SetupScreenTests
     <InlineData("FamilyNOACategory")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ParticipantOtherDocument")>
     <InlineData("FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument")>
-    <InlineData("FamilyNOATemplate", "FamilyNOACategory")>
+    <InlineData("FamilyNOATemplate", "FamilyNOACategory", Nothing, "Program")>
     <InlineData("FamilyRequiredDocument")>
     <InlineData("FamilyStatus")>
     <InlineData("FixedFeeType")>
     <InlineData("FoodProgramEligibility", "FoodProgramEligibilityStatus")>
     <InlineData("FoodProgramEligibilityStatus")>
     <InlineData("FullTimeCutoff")>
-    <InlineData("FullTimeCutoffByProgram")>
+    <InlineData("FullTimeCutoffByProgram", Nothing, Nothing, "Program")>
     <InlineData("Gender")>
     <InlineData("GradeLevel")>
     <InlineData("Holiday")>
@@ -70,7 +70,7 @@ Public Class SetupScreenTests
     <InlineData("PovertyThreshold")>
     <InlineData("Program")>
     <InlineData("ProgramGroup")>
-    <InlineData("ProgramGroupProgram", "ProgramGroup")>
+    <InlineData("ProgramGroupProgram", "ProgramGroup", Nothing, "Program")>
     <InlineData("ProviderClassification")>
     <InlineData("ProviderNOATemplate")>
     <InlineData("ProviderNonOperationalDayType")>
@@ -79,11 +79,11 @@ Public Class SetupScreenTests
     <InlineData("ProviderStatus")>
     <InlineData("ProviderType")>
     <InlineData("RMRDescription")>
-    <InlineData("RMRMultiplier")>
+    <InlineData("RMRMultiplier", Nothing, Nothing, "RMRDescription")>
     <InlineData("Race")>
     <InlineData("Rank")>
     <InlineData("RateBook")>
-    <InlineData("RateBookDetailDescription", "BillingCategory")>
+    <InlineData("RateBookDetailDescription", "BillingCategory", Nothing, "Program")>
     <InlineData("RateType")>
     <InlineData("RegionalMarketRate")>
     <InlineData("Relationship")>
@@ -93,13 +93,13 @@ Public Class SetupScreenTests
     <InlineData("SMSTemplate")>
     <InlineData("SpecialNeed")>
     <InlineData("Specialist")>
-    <InlineData("SpecialistUser")>
+    <InlineData("SpecialistUser", Nothing, Nothing, "Specialist")>
     <InlineData("TerminationReason")>
     <InlineData("TransactionType")>
     <InlineData("VendorType")>
     <InlineData("ZipCodeGroup")>
     <InlineData("ZipCodeGroupZipCode", "ZipCodeGroup")>
-    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing, Optional listedUnderParent As String = Nothing)
+    Public Sub ScreenAddsListsEditsAndDeletesARow(screen As String, Optional parent As String = Nothing, Optional listedUnderParent As String = Nothing, Optional keys As String = Nothing)
         Dim path = "/Setup/" & screen
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
         Dim add = Site.GetPage(path & "/Add")
@@ -119,12 +119,18 @@ Public Class SetupScreenTests
             fields(Array.IndexOf(fields, "MinAge") + 1) = above.ToString()
             fields(Array.IndexOf(fields, "MaxAge") + 1) = (above + 1).ToString()
         End If
+        Dim AddOn = Function(other As String)
+                        Dim otherAdd = Site.GetPage("/Setup/" & other & "/Add")
+                        Return Regex.Match(Site.Post(FormAction(otherAdd), Filled(otherAdd, tag, tag)), "/Setup/" & other & "/Edit/(\d+)\?").Groups(1).Value
+                    End Function
+        ' The rows that the screen's keys name (a program, provider, RMR description, specialist) are made first on their own screens.
+        For Each key In If(keys, "").Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+            fields(Array.IndexOf(fields, key & "ID") + 1) = If(key = "Provider", ChildProviderData.NewProvider(Site, "Provider " & tag).ToString(), AddOn(key))
+        Next
         Dim parentId As String = Nothing
         If parent IsNot Nothing Then
             ' A row that the screen lists only with its parent (joined in the list's query) gets a new parent row.
-            Dim parentAdd = Site.GetPage("/Setup/" & parent & "/Add")
-            Dim parentCreated = Site.Post(FormAction(parentAdd), Filled(parentAdd, tag, tag))
-            parentId = Regex.Match(parentCreated, "/Setup/" & parent & "/Edit/(\d+)\?").Groups(1).Value
+            parentId = AddOn(parent)
             fields(Array.IndexOf(fields, parent & "ID") + 1) = parentId
         End If
         Dim created = Site.Post(FormAction(add), fields)
