@@ -618,6 +618,19 @@ Public Class FamilyScreenTests
         Assert.Contains("HF2," & id & "," & eligibility, file)
     End Sub
 
+    ''' <summary>J049: the file that the CARE records export gives (a division's families) is imported on the same form: the
+    ''' file names no division, so its family comes in the importing user's.</summary>
+    <Fact>
+    Public Sub CareRecordsExportedAreImportedInTheUsersDivision()
+        Dim lastName = "Imp" & TestData.UniqueText()
+        Dim division = Regex.Match(Site.Post("/Setup/Division/Create?parentId=0", "Name", lastName, "DivisionCode", "D", "ReferenceNumberRequired", "false", "Inactive", "false"), "/Setup/Division/Edit/(\d+)\?").Groups(1).Value
+        Dim id = AddFamily(lastName)
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", division, "DivisionTransferDate", "03/01/2026")
+        Dim file = Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", division, "ProgramGroupID", "0", "StartDate", "", "StopDate", "")
+        PostFile("/CaseManagement/UpdateImportCARERecords", "FileLocation", file, "Export", "false")
+        Assert.Equal(lastName.ToUpper() & " 1", Sql("SELECT ""PrimaryLastName"" || ' ' || ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyUniqueID"" = '" & id & "'"))
+    End Sub
+
     ''' <summary>The case file's own tabs save their fields: CalWORKs dates, the family fee's payment plan date and the
     ''' social worker (created on the first save).</summary>
     <Fact>

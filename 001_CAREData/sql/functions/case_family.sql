@@ -1059,8 +1059,9 @@ RETURNS void LANGUAGE sql AS $$ SELECT "cf_VALSATROChildUpdate"('ST112', "criFam
 
 -- The CARE records import (Home/UpdateImportCARERecords) stages a file's lines in the timp* tables, then moves them:
 -- DeleteImportTables empties the stage; ImportTmpFamily adds each staged family not yet imported (its FamilyUniqueID
--- not on a family), in its staged division, with its eligibilities, need statuses, income records (one a size and
--- date, with its lines), notes and specialists; ImportTmpChild adds each staged child not yet imported to its family.
+-- not on a family), in its staged division (else the importing user's: the file has none), with its eligibilities, need
+-- statuses, income records (one a size and date, with its lines), notes and specialists; ImportTmpChild adds each
+-- staged child not yet imported to its family.
 CREATE OR REPLACE FUNCTION "DeleteImportTables"() RETURNS integer LANGUAGE plpgsql AS $$
 DECLARE t text;
 BEGIN
@@ -1091,7 +1092,8 @@ BEGIN
         nullif(t."SecondaryNativeLanguageID", 0), t."SecondaryHomePhone", t."Address1", t."Address2", t."City", t."State", t."ZipCode",
         t."MailAddress1", t."MailAddress2", t."MailCity", t."MailState", t."MailZipCode", t."PrimaryEmailAddress", t."SecondaryEmailAddress",
         nullif(t."FIPSCountyID", 0), t."WaiveFee", t."Spanish", t."SingleParent", t."CaseNumber", t."PID", t."FoodProgramCaseNumber",
-        t."CalWORKsID", t."FDPIRID", t."KINGAPID", t."PaymentPlanDate", t."DivisionID", t."SSNConsent", t."Certified", t."FamilyFeeSchedule",
+        t."CalWORKsID", t."FDPIRID", t."KINGAPID", t."PaymentPlanDate",
+        coalesce(nullif(t."DivisionID", 0), (SELECT u."DivisionID" FROM "tlkpUser" u WHERE u."UserID" = "criUserID")), t."SSNConsent", t."Certified", t."FamilyFeeSchedule",
         t."CashAidTermDate", t."IneligibilityDate", t."Stage1Date", t."Stage2Date", t."Stage3Date", t."DiversionDate", t."Stage1Stop",
         t."Stage2Stop", t."Stage3Stop", coalesce(t."OnAid", false), coalesce(t."NoLongerOnAid", false), coalesce(t."TwoParent", false),
         nullif(t."TerminationReasonID", 0), false, false, false, "criUserID", localtimestamp
