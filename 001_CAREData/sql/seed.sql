@@ -668,7 +668,9 @@ SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max(
 -- the family fee ledger's transaction types by the codes the code names: 01 the family fee (CashReceiptEntryController,
 -- ARTransactionReport), 02 a payment (offered on cash receipt entry, whose new receipt takes type 2: CashReceiptEntryController
 -- RequeryTransaction), 03 a fee adjustment, 04 a payment plan's rows.
-INSERT INTO "tlkpCommunicationType" ("CommTypeID", "CommType", "CommTypeCode") VALUES (1, 'Phone', '01') ON CONFLICT DO NOTHING;
+-- Contact types: 06 is the cell phone that the family, provider and emergency contacts look for (FamilyContactRepository,
+-- ProviderContactRepository, ChildEmergencyContactRepository).
+INSERT INTO "tlkpCommunicationType" ("CommTypeID", "CommType", "CommTypeCode") VALUES (1, 'Phone', '01'), (2, 'Cell Phone', '06') ON CONFLICT DO NOTHING;
 INSERT INTO "tlkpTransactionType" ("TransactionTypeID", "TransactionType", "TransactionTypeCode", "ShowInCashReceiptEntry") VALUES
     (1, 'Family Fee', '01', false), (2, 'Payment', '02', true), (3, 'Adjustment', '03', false), (4, 'Payment Plan', '04', false)
     ON CONFLICT DO NOTHING;

@@ -1070,13 +1070,13 @@ Public Class FamilyScreenTests
         Return Net.WebUtility.HtmlDecode(Regex.Match(page, "<form [^>]*action=""([^""]*" & Regex.Escape(part) & "[^""]*)""").Groups(1).Value)
     End Function
 
-    ''' <summary>J022: the contacts tab tells whether the family has a cell phone contact (contact type code 06).</summary>
+    ''' <summary>J022: the contacts tab tells whether the family has a cell phone contact (contact type code 06, seeded).</summary>
     <Fact>
     Public Sub ContactsTabTellsWhetherTheFamilyHasACellPhoneContact()
         Dim id = AddFamily("Cell" & TestData.UniqueText())
         Dim tab = Site.GetPage("/CaseManagement/Family/Contact/" & id)
         Assert.Contains("""result"":false", PageCalls.CallForm(Site, tab, "FamilyContact/CellPhoneContacts"))
-        Dim cell = Sql("INSERT INTO ""tlkpCommunicationType"" (""CommType"", ""CommTypeCode"") VALUES ('Cell phone', '06') RETURNING ""CommTypeID""").ToString()
+        Dim cell = Sql("SELECT min(""CommTypeID"") FROM ""tlkpCommunicationType"" WHERE ""CommTypeCode"" = '06'").ToString()
         Site.Post("/CaseManagement/FamilyContact/Create?parentId=" & id, "FamilyID", id.ToString(), "ParentTypeID", "1", "ContactTypeID", cell, "Detail", "(555) 123-4567")
         Assert.Contains("""result"":true", PageCalls.CallForm(Site, tab, "FamilyContact/CellPhoneContacts"))
     End Sub
