@@ -69,5 +69,7 @@
         <input type="submit" value="Calculate" /></form>
     <form data-call method="get" action="<%= Url.Action("ShowDetail_Multiple") %>"><% list() %><input type="submit" value="Show payments" /></form>
     <% End If %>
-    <p><%= Html.ActionLink("Clear", "Clear") %> | <%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
+    <% ' Clear takes a post, and returns to this view (PPEntryView). %>
+    <form method="post" action="<%= Url.Action("Clear") %>"><input type="hidden" name="PPEntryView" value="<%= ViewData("View") %>" /><input type="submit" value="Clear" /></form>
+    <p><%= Html.ActionLink("Pre-voucher report", "PreVoucherReportCriteria") %></p>
 </asp:Content>
