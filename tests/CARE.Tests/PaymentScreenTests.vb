@@ -48,6 +48,17 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
+    ''' <summary>J088: the entry page's Clear form posts, empties the user's calculated lines and returns to the page's view.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntryClearEmptiesTheCalculatedLines()
+        Dim c = PaymentCase.Create()
+        Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026&setDefault=false")
+        Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", $"View=1&ChildID={c.Child}&ProviderID={c.Provider}&{October}&PaymentSource=2"))
+        Assert.NotEqual(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblTimeSheetResult"" WHERE ""ChildID"" = {c.Child}")))
+        Assert.Contains("<h2>Provider Payment Entry</h2>", PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"), "/Clear"))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblTimeSheetResult"" WHERE ""ChildID"" = {c.Child}")))
+    End Sub
+
     ''' <summary>J088: the waived/delinquent fee form takes the payment type coded WF and its post saves the fee.</summary>
     <Fact>
     Public Sub WaivedDelinquentFeeIsSavedUnderThePaymentTypeWF()
