@@ -26,7 +26,7 @@
                added(p.Name) = Request(p.Name)
            Next
        End If %>
-    <p><a href="<%= If(adds Is Nothing, Url.Action("Add", New With {.parentId = ViewData("parentId")}), Url.Action(adds.Name, added)) %>">Add</a></p>
+    <p><a href="<%= If(adds Is Nothing, Url.Action("Add", New With {.parentId = ViewData("parentId"), .familyID = ViewData("FamilyID")}), Url.Action(adds.Name, added)) %>">Add</a></p>
     <% Html.RenderAction(content, values)
        ' An effective date's list: the controller's own add and edit for that date (AddRank, EditRank, AddFee ...) and
        ' the deletion of that date's schedule (DeleteRankSchedule ..., called in place), their fields from the ViewData values of their names.

@@ -275,6 +275,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             ViewData("FamilyID") = familyID
             ViewData("TabFormat") = _FamilyNOARepository.GetNOATabFormat
+            ' The list (Shared/List.aspx) gives ListContent its format under the parameter's name.
+            ViewData("format") = ViewData("TabFormat")
 
             ViewData("Header1") = "Effective Date"
             ViewData("Header2") = "NOA Type"
