@@ -260,6 +260,15 @@ Public Class FamilyScreenTests
                                                     Select(Function(t) String.Format(left, t, noaID, copyID))))))
     End Sub
 
+    ''' <summary>J035: the notice Add page's Back to the list opens the family's notices (the list named no family and answered 500).</summary>
+    <Fact>
+    Public Sub NoticeAddPageLeadsBackToTheFamilysNotices()
+        Dim id = AddFamily("Back" & TestData.UniqueText())
+        Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", id.ToString(), "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026", "NOAText", "Back list", "FamilyNOATypeID", "5")
+        Dim back = Regex.Match(Site.GetPage($"/CaseManagement/FamilyNOA/Add?parentId={id}&familyID={id}"), "<a href=""([^""]*)"">Back to the list").Groups(1).Value
+        Assert.Contains("Back list", Site.GetPage(Net.WebUtility.HtmlDecode(back)))
+    End Sub
+
     ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
     ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
     <Fact>
