@@ -102,7 +102,8 @@ Public Class ReportsATests
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
     End Sub
 
-    ''' <summary>J094: the hours per child are read from the attendance submitted (moved to the history) as from the working one.</summary>
+    ''' <summary>J094: the hours per child are read from the attendance submitted (moved to the history) as from the working one; row 2b
+    ''' counts children, not amounts.</summary>
     <Fact>
     Public Sub J094_ACF700_HoursOfSubmittedAttendance()
         ' The family in a division of its own, its provider a child's home (H); February's 13 hours submitted.
@@ -111,7 +112,10 @@ Public Class ReportsATests
                            "p AS (UPDATE ""tblProvider"" SET ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM t) WHERE ""ProviderID"" = " & Prov & "), " &
                            "f AS (UPDATE ""tblFamily"" SET ""DivisionID"" = (SELECT ""DivisionID"" FROM d) WHERE ""FamilyID"" = " & Fam & ") SELECT ""DivisionID"" FROM d").ToString()
         Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28')")
-        AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", division, "StartDate", "02/01/2026", "StopDate", "02/28/2026"), "13.00")
+        Dim acf700 = Report("/Reports/ACF700Report/DisplayReport", "DivisionID", division, "StartDate", "02/01/2026", "StopDate", "02/28/2026")
+        AssertPdf(acf700, "13.00")
+        ' Row 2b counts the children of each setting: the amount paid (1234.56) is not among them.
+        Assert.DoesNotContain("(1234.5600)", acf700)
     End Sub
 
     <Fact>

@@ -349,7 +349,7 @@ $$;
 
 -- ACF-700: families and children served (paid for) in the period by setting (provider type code C center, F family
 -- home, G group home, H child's home; relative or not), with average monthly hours per child (working and submitted
--- attendance).
+-- attendance). The *Sum columns are the totals of row 2b: the children of each setting, not the amounts paid.
 CREATE OR REPLACE FUNCTION "srptACF700"("DivisionID" integer DEFAULT 0, "StartDate" timestamp DEFAULT NULL, "StopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCityStateZip" text, "Contact" text, "Phone" text, "Extension" text,
                "Description" text, "FamilyCount" bigint, "AvgChildCount" numeric,
@@ -376,12 +376,12 @@ LANGUAGE sql STABLE AS $$
            count(DISTINCT l."ChildID") FILTER (WHERE code = 'C'), count(DISTINCT l."ChildID") FILTER (WHERE code = 'C'),
            count(DISTINCT l."ChildID") FILTER (WHERE code = 'H'), count(DISTINCT l."ChildID") FILTER (WHERE code = 'F'),
            count(DISTINCT l."ChildID") FILTER (WHERE code = 'G'),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'H' AND rel), 0), coalesce(sum(l."Total") FILTER (WHERE code = 'H' AND NOT rel), 0),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'F' AND rel), 0), coalesce(sum(l."Total") FILTER (WHERE code = 'F' AND NOT rel), 0),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'G' AND rel), 0), coalesce(sum(l."Total") FILTER (WHERE code = 'G' AND NOT rel), 0),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'C'), 0), coalesce(sum(l."Total") FILTER (WHERE code = 'C'), 0),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'H'), 0), coalesce(sum(l."Total") FILTER (WHERE code = 'F'), 0),
-           coalesce(sum(l."Total") FILTER (WHERE code = 'G'), 0),
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'H' AND rel)::numeric, count(DISTINCT l."ChildID") FILTER (WHERE code = 'H' AND NOT rel)::numeric,
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'F' AND rel)::numeric, count(DISTINCT l."ChildID") FILTER (WHERE code = 'F' AND NOT rel)::numeric,
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'G' AND rel)::numeric, count(DISTINCT l."ChildID") FILTER (WHERE code = 'G' AND NOT rel)::numeric,
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'C')::numeric, count(DISTINCT l."ChildID") FILTER (WHERE code = 'C')::numeric,
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'H')::numeric, count(DISTINCT l."ChildID") FILTER (WHERE code = 'F')::numeric,
+           count(DISTINCT l."ChildID") FILTER (WHERE code = 'G')::numeric,
            round(avg(l.hrs) FILTER (WHERE code = 'C'), 2), round(avg(l.hrs) FILTER (WHERE code = 'F'), 2),
            round(avg(l.hrs) FILTER (WHERE code = 'G'), 2), round(avg(l.hrs) FILTER (WHERE code = 'H'), 2)
     FROM l LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
