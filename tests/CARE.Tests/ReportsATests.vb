@@ -65,14 +65,18 @@ Public Class ReportsATests
         Assert.DoesNotContain("Payee " & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"MinimumPayment", "5000"}).ToArray()))
     End Sub
 
-    ''' <summary>J091/J092: the forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none.</summary>
+    ''' <summary>J091/J092: the forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none;
+    ''' the export's empty leading fields keep their commas.</summary>
     <Fact>
     Public Sub J091_J092_TheFormsAsTheyComePrintAndExport()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "MinimumPayment", "", "StartDate", "", "StopDate", "", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
         AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T)
         AssertPdf(Report("/Reports/_1099NECReport/DisplayReport", criteria), "Payee " & T)
-        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099MISCReport/Export", criteria))
-        Assert.Contains(",PAYEE " & T.ToUpper() & ",", Report("/Reports/_1099NECReport/Export", criteria))
+        ' Each row keeps its eight fields where the first are empty (the seed's agency has no federal ID).
+        For Each export In {"/Reports/_1099MISCReport/Export", "/Reports/_1099NECReport/Export"}
+            Dim row = Report(export, criteria).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries).Single(Function(l) l.Contains(",PAYEE " & T.ToUpper() & ","))
+            Assert.Equal(8, row.Split(","c).Length)
+        Next
     End Sub
 
     <Fact>

@@ -162,7 +162,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             For Each row As DataRow In ds.Tables.Item(0).Rows
                 Dim line2 As String = ""
                 For Each column As DataColumn In ds.Tables.Item(0).Columns
-                    If line2 <> "" Then line2 += ","
+                    If column.Ordinal > 0 Then line2 += ","
                     ' Every value is upper-cased. A DBNull value becomes an empty string.
                     line2 += row.Item(column.ColumnName).ToString.ToUpper
                 Next

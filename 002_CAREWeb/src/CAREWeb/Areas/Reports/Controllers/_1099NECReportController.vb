@@ -163,7 +163,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             For Each row As DataRow In dsResults.Tables(0).Rows
                 Dim str As String = ""
                 For Each col As DataColumn In dsResults.Tables(0).Columns
-                    If str <> "" Then
+                    If col.Ordinal > 0 Then
                         str += ","
                     End If
                     ' Values are upper-cased. A null column gives an empty field, because
