@@ -104,6 +104,12 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J186_AbsentOnlyOnTheSchedulesDays()
+        ' Scheduled Mondays only: attended 2 and 3 February, A on the other Mondays (9, 16, 23), the other weekdays empty.
+        Assert.Contains("Kid" & T & " X X A A A Kim", ReportsATests.Texts(Report("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch")))
+    End Sub
+
+    <Fact>
     Public Sub J192_OutstandingInvoices_OnlyUnpaidMonths()
         ' March is paid (voucher 7002), April is not: April's full-time rate is outstanding.
         AssertPdf(Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=4"), "04/2026|$50.00|Kid{T}, Kim")

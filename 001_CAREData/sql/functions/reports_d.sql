@@ -604,7 +604,8 @@ $$;
 -- Meal checklist: each child scheduled in the month with its classroom and food program eligibility (empty where no
 -- band matches), and for each of
 -- the month's weekdays (as in the header) X when the child attended (working or submitted attendance with hours and no
--- absence recorded, as reports_a's rptaAttendanceDays reads a day), A when scheduled and absent.
+-- absence recorded, as reports_a's rptaAttendanceDays reads a day), A on a day of the schedule's day lines
+-- (tlnkScheduleDetailDay) without attendance; a day the schedule does not cover is left empty.
 CREATE OR REPLACE FUNCTION "srptMealChecklist"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criSpecialistID" double precision DEFAULT 0)
@@ -620,7 +621,9 @@ LANGUAGE sql STABLE AS $$
                                                    WHERE a."TotalHours" > 0)
                                            AND NOT EXISTS (SELECT 1 FROM "tblChildAbsence" ca WHERE ca."ChildID" = x."ChildID"
                                                            AND g::date BETWEEN ca."AbsenceStartDate"::date AND coalesce(ca."AbsenceStopDate", ca."AbsenceStartDate")::date) THEN 'X'
-                                      WHEN g BETWEEN x."StartDate" AND coalesce(x."StopDate", g) THEN 'A' ELSE '' END ORDER BY g)
+                                      WHEN g BETWEEN x."StartDate" AND coalesce(x."StopDate", g)
+                                           AND EXISTS (SELECT 1 FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd ON dd."ScheduleDetailID" = sd."ScheduleDetailID"
+                                                       WHERE sd."ScheduleID" = x."ScheduleID" AND dd."DayID" = extract(dow FROM g) + 1) THEN 'A' ELSE '' END ORDER BY g)
                 FROM generate_series("criStartDate", "criStopDate", interval '1 day') g WHERE extract(isodow FROM g) < 6) d
         FROM "rptdSchedules"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID") x
         JOIN "tblChild" c ON c."ChildID" = x."ChildID"
