@@ -101,6 +101,16 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J130_DetailPrintsCurrentDataOfASubmittedMonth()
+        ' February submitted (moved to the history): its current data has no lines and prints, its history the child's.
+        Own()
+        Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28')")
+        Const criteria = "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&ClaimingMethod=1&DataSource="
+        AssertPdf(Report("/Reports/ChildAndAdultCareFoodProgramReport/DisplayDetailReport", criteria & "1"), "Child & Adult Care Food Program Detail Report|Total:")
+        AssertPdf(Report("/Reports/ChildAndAdultCareFoodProgramReport/DisplayDetailReport", criteria & "2"), "Kid{T}, Kim \({Kid}\)|Lunch Base")
+    End Sub
+
+    <Fact>
     Public Sub J142_RegisterMarksDaysWithTheLettersOfItsKey()
         ' February: present 2 and 3, excused (Ill) on the 4th, the other scheduled weekdays unexcused.
         Assert.Contains("Kid" & T & " Kim 1 1 A U U ", ReportsATests.Texts(Report("/Reports/EnrollmentAttendanceRegisterReport/DisplayReport",
