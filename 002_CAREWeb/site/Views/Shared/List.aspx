@@ -8,8 +8,9 @@
     <%
         Dim action = CStr(ViewContext.RouteData.Values("action"))
         Dim content = If(action.Contains("List"), action.Replace("List", "ListContent"), action & "Listing")
-        Dim method = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = content)
-        If method Is Nothing Then content = "ListContent" : method = ViewContext.Controller.GetType().GetMethod("ListContent")
+        ' The content action by that name, else the controller's own of that name's ending (NonOpDaysListContentBySearchQuery for ListBySearchQuery).
+        Dim method = ViewContext.Controller.GetType().GetMethods().Where(Function(m) m.Name.EndsWith(content)).OrderBy(Function(m) m.Name.Length).FirstOrDefault()
+        If method Is Nothing Then content = "ListContent" : method = ViewContext.Controller.GetType().GetMethod("ListContent") Else content = method.Name
         Dim values As New RouteValueDictionary
         For Each p In method.GetParameters()
             If ViewData(p.Name) IsNot Nothing Then values(p.Name) = If(p.ParameterType Is GetType(String) AndAlso TypeOf ViewData(p.Name) Is String(), String.Join(",", CType(ViewData(p.Name), String())), ViewData(p.Name))
