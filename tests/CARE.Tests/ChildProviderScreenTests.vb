@@ -408,8 +408,12 @@ Public Class ChildProviderScreenTests
             Assert.Contains("<h2>New schedule row (schedule " & scheduleID & ", payment type 01)</h2>", rowForm)
             ' The row starts with the payment type of the route's code (else a saved row is listed under none).
             Assert.Contains("name=""PaymentTypeID"" type=""text"" value=""" & regularID & """", rowForm)
-            Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
+            Dim rowPage = Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "17:00", "Hours", "9", "WeeklyHours", "45", "FullTimeRate", "300", "Monday", "true", "Tuesday", "true")
+            ' The row's page leads back to the schedule's rows with the working copy kept: the row, not yet saved, is listed.
+            Dim back = Net.WebUtility.HtmlDecode(Regex.Match(rowPage, "href=""([^""]*)"">Back to the list<").Groups(1).Value)
+            Assert.StartsWith("/CaseManagement/Schedule/Enrollment/" & scheduleID & "/0", back)
+            Assert.Matches("/Enrollment/0/Show/01/\d+", Site.GetPage(back))
             ' A deleted row is gone from the working copy with its days (their delete cascades).
             Site.Post(route & "0/Create/01", "ScheduleID", scheduleID.ToString(), "PaymentTypeID", regularID.ToString(), "RateTypeID", rateTypeID.ToString(),
                       "StartTime", "08:00", "StopTime", "12:00", "Hours", "4", "WeeklyHours", "4", "FullTimeRate", "100", "Wednesday", "true")
@@ -574,6 +578,11 @@ Public Class ChildProviderScreenTests
         Site.GetPage(screen & "CopyFedsHolidays?Dates=&Year=2028&ProviderID=" & providerID)
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContent?parentId=" & providerID))
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2028,12/31/2028"))
+        ' The tab's Search (its own page) lists the days of its range.
+        Dim tab = Site.GetPage("/CaseManagement/Provider/NonOperationalDays/" & providerID)
+        Dim search = Site.GetPage(Regex.Match(tab, "action=""([^""]+/ListBySearchQuery)""").Groups(1).Value & "?query=" & Uri.EscapeDataString("12/01/2028,12/31/2028"))
+        Assert.Contains("Christmas Day", search)
+        Assert.DoesNotContain("Independence Day", search)
         Dim selector = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/NonOperationalDays/" & providerID), "HolidaySelector?")
         Assert.Contains("value=""12/25/2029""", PageCalls.CallForm(Site, selector, "HolidaySelectorDetail", "Year", "2029"))
     End Sub

@@ -374,6 +374,17 @@ Public Class SetupScreenTests
         Assert.Contains("""name"":""Track " & tag, Site.Fill(Site.GetPage("/Setup/SchoolTrack/Add"), "SchoolTrackTemplateID", template))
         Dim search = SendForm(Site.GetPage("/Setup/SchoolTrackTemplate"), "SchoolTrackTemplate/SearchCriteria", True)
         Assert.Contains("""name"":""Track " & tag, SendForm(search, "SchoolTrackTemplate/Search", True, "Name", "Track " & tag))
+        ' J326: the template's tracks page lists a linked track under its own controller: its Delete deletes the track, not the template of its number.
+        Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
+        Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
+        Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
+        Dim track = AttendanceFeeData.Scalar("SELECT min(""SchoolTrackID"") FROM ""tlkpSchoolTrack"" WHERE ""SchoolID"" = @p0", CInt(school)).ToString()
+        SendForm(SendForm(Site.GetPage("/Setup/SchoolTrackTemplate"), "SchoolTrackTemplate/VacationAndSchoolAssignment", False, "parentId", template), "SchoolTrackTemplate/Link", True, "boolLink", "true", "IDs", track)
+        Dim tracks = Site.GetPage("/Setup/SchoolTrackTemplate/VacationAndSchoolAssignment?parentId=" & template)
+        Dim delete = Regex.Match(tracks, "<form data-call method=""post"" action=""(/Setup/\w+/Delete/" & track & ")""").Groups(1).Value
+        Assert.Equal("/Setup/SchoolTrack/Delete/" & track, delete)
+        Assert.Contains("successfully deleted", Site.Post(delete))
+        Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpSchoolTrack"" WHERE ""SchoolTrackID"" = @p0", CInt(track))))
         ' J326: the template goes with its vacations.
         Site.Post("/Setup/SchoolTrackTemplate/Delete/" & template)
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpTemplateSchoolTrack"" WHERE ""TemplateSchoolTrackID"" = @p0) + " &
