@@ -180,9 +180,10 @@ var care = (function () {
             page.open("GET", location.href);
             page.onload = function () {
                 var doc = new DOMParser().parseFromString(page.responseText, "text/html"), main = document.getElementById("main"), fresh = doc.getElementById("main");
-                // A notice the action left for the page it led to (a list it redirected to) is its message.
+                // A notice the action left for the page it led to (a list it redirected to) is its message; the answer of a
+                // call that was not redirected is shown, whatever notice the page carries.
                 var notice = [].filter.call(doc.querySelectorAll("p.notice"), function (p) { return !p.closest("#main"); })[0];
-                if (fragment && notice) { message = notice.textContent; fragment = false; }
+                if (fragment && notice && r.responseURL && r.responseURL !== new URL(url, location.href).href) { message = notice.textContent; fragment = false; }
                 if (page.status === 200 && main && fresh) {
                     var lists = function (e) { return [].filter.call(e.querySelectorAll("table"), function (t) { return !t.parentNode.closest("table"); }); };
                     var old = lists(main), now = lists(fresh);
