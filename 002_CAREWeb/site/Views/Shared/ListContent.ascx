@@ -68,21 +68,22 @@
 </table>
 <% If rows.Count = 0 Then %><p>No records.</p><% End If %>
 <%
-    ' A paged list (PaginatedList) links its other pages: its navigation action with its route values, the page,
-    ' and that action's other parameters from ViewData (the effective date or description the list is for).
+    ' A paged list (PaginatedList) opens its other pages in place (a data-call form, care.js): its navigation action with
+    ' its route values and that action's other parameters from ViewData (the effective date or description the list is
+    ' for), a button for each page.
     If Model IsNot Nothing AndAlso Model.GetType().GetProperty("TotalPages") IsNot Nothing AndAlso Model.TotalPages > 1 Then
         Dim navigation = ViewContext.Controller.GetType().GetMethods().FirstOrDefault(Function(m) m.Name = Model.NavigationAction)
+        Dim values = New RouteValueDictionary(Model.NavigationRouteValues)
+        If navigation IsNot Nothing Then
+            For Each p In navigation.GetParameters()
+                If Not values.ContainsKey(p.Name) AndAlso ViewData(p.Name) IsNot Nothing Then values(p.Name) = ViewData(p.Name)
+            Next
+        End If
+        values.Remove("Page")
 %>
-<p class="pages">Page
-<%      For pageNumber As Integer = 1 To CInt(Model.TotalPages)
-            Dim values = New RouteValueDictionary(Model.NavigationRouteValues)
-            If navigation IsNot Nothing Then
-                For Each p In navigation.GetParameters()
-                    If Not values.ContainsKey(p.Name) AndAlso ViewData(p.Name) IsNot Nothing Then values(p.Name) = ViewData(p.Name)
-                Next
-            End If
-            values("Page") = pageNumber %>
-    <% If pageNumber = Model.PageIndex Then %><%= pageNumber %><% Else %><a href="<%= Url.Action(Model.NavigationAction, Model.NavigationController, values) %>"><%= pageNumber %></a><% End If %>
+<form data-call method="get" action="<%= Url.Action(Model.NavigationAction, Model.NavigationController, values) %>" class="pages">Page
+<%      For pageNumber As Integer = 1 To CInt(Model.TotalPages) %>
+    <% If pageNumber = Model.PageIndex Then %><%= pageNumber %><% Else %><button type="submit" name="Page" value="<%= pageNumber %>"><%= pageNumber %></button><% End If %>
 <%      Next %>
-</p>
+</form>
 <%  End If %>

@@ -23,7 +23,9 @@
 </table>
 <p>Total <span id="Total"><%= String.Format("{0:N2}", ViewData("Total")) %></span>, on hold <span id="TotalOnHold"><%= String.Format("{0:N2}", ViewData("TotalOnHold")) %></span>,
    to post <span id="TotalBalance"><%= String.Format("{0:N2}", ViewData("TotalBalance")) %></span>; page <%= Model.PageIndex %> of <%= Model.TotalPages %>.</p>
-<% If Model.HasNextPage Then
-       Dim values = New RouteValueDictionary(Model.NavigationRouteValues) : values("Page") = Model.PageIndex + 1 ' the list's values hold Page (-1) %>
-<p><%= Html.ActionLink("Next page", Model.NavigationAction, Model.NavigationController, values, Nothing) %></p>
+<% If Model.HasNextPage Then %>
+<form data-call method="get" action="<%= Url.Action(Model.NavigationAction, Model.NavigationController) %>">
+    <% Dim values = New RouteValueDictionary(Model.NavigationRouteValues) : values("Page") = Model.PageIndex + 1 ' the list's values hold Page (-1)
+       For Each v In values %><input type="hidden" name="<%= v.Key %>" value="<%= Html.AttributeEncode(v.Value) %>" /><% Next %>
+    <input type="submit" value="Next page" /></form>
 <% End If %>

@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<form method="get" action="<%= Url.Action("Search", "User") %>">
+<form data-call novalidate="novalidate" method="get" action="<%= Url.Action("Search", "User") %>">
     <label for="Name">Name</label> <%= Html.TextBox("Name") %>
     <label for="UserName">Logon</label> <%= Html.TextBox("UserName") %>
     <input type="submit" value="Search" />
