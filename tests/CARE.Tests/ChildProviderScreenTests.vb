@@ -575,7 +575,11 @@ Public Class ChildProviderScreenTests
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContent?parentId=" & providerID))
         Assert.Contains("Christmas Day", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2028,12/31/2028"))
         Dim selector = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/NonOperationalDays/" & providerID), "HolidaySelector?")
-        Assert.Contains("value=""12/25/2029""", PageCalls.CallForm(Site, selector, "HolidaySelectorDetail", "Year", "2029"))
+        ' Another year's holidays open in place with their own Copy, which copies the ticked ones.
+        Dim year = PageCalls.CallForm(Site, selector, "HolidaySelectorDetail", "Year", "2029")
+        Assert.Contains("value=""12/25/2029""", year)
+        PageCalls.CallForm(Site, year, "CopyFedsHolidays", "Dates", "12/25/2029")
+        Assert.Contains("12/25/2029", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2029,12/31/2029"))
     End Sub
 
     ''' <summary>J058: the provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>

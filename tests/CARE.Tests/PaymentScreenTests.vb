@@ -282,7 +282,9 @@ Public Class PaymentScreenTests
         Dim bank = PaymentCase.Scalar($"INSERT INTO ""tlkpBankAccount"" (""BankAccountCode"", ""Description"", ""BankAccountNumber"", ""NextCheckNumber"") VALUES ('B{c.Tag}', 'Test', '1', {number}) RETURNING ""BankAccountID""")
 
         ' Print the voucher's check from the bank account's next number (the print form posts to the voucher report).
-        Assert.Contains("Print checks", Site.GetPage(Area & "CheckRegister/PrintCheck"))
+        Dim printPage = Site.GetPage(Area & "CheckRegister/PrintCheck")
+        Assert.Contains("Print checks", printPage)
+        Assert.Contains($"""nextNumber"":{number}", PageCalls.CallFill(Site, printPage, "NextCheckNumber", "CheckBankAccountID", bank.ToString()))
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, "/Reports/VoucherReport/PrintCheckReport",
             SiteFixture.Form("DivisionID", "0", "ChildID", c.Child, "DataSource", "1", "CheckBankAccountID", bank.ToString(), "CheckDate", "12/2/2026", "CheckRun", "False", "Address", "1")))
         Assert.StartsWith("%PDF-", pdf)

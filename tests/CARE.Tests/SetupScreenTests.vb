@@ -220,7 +220,8 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("<td>2500.0000</td>", page())
     End Sub
 
-    ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next (HolidayListContentPage).</summary>
+    ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
+    ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays).</summary>
     <Fact>
     Public Sub HolidaysAreListedByPages()
         Dim tag = TestData.UniqueText()
@@ -228,8 +229,13 @@ Public Class SetupScreenTests
         Site.Post(FormAction(add), "Date", String.Join(",", Enumerable.Range(1, 21).Select(Function(d) "01/" & d.ToString("00") & "/1950")), "Name", tag, "Federal", "false")
         Dim page = Site.GetPage("/Setup/Holiday")
         Assert.Equal(20, Regex.Matches(page, "/Setup/Holiday/Edit/").Count)
-        Dim lastPage = Site.GetPage(WebUtility.HtmlDecode(Regex.Matches(Regex.Match(page, "<p class=""pages"">.*?</p>", RegexOptions.Singleline).Value, "href=""([^""]*HolidayListContentPage[^""]*)""").Cast(Of Match)().Last().Groups(1).Value))
-        Assert.Contains("<td>1/1/1950</td><td>" & tag & "</td>", lastPage)
+        Dim last = Regex.Matches(Regex.Match(page, "<form data-call method=""get"" [^>]*class=""pages"">.*?</form>", RegexOptions.Singleline).Value, "name=""Page"" value=""(\d+)""").Cast(Of Match)().Last().Groups(1).Value
+        Assert.Contains("<td>1/1/1950</td><td>" & tag & "</td>", PageCalls.CallForm(Site, page, "HolidayListContentPage", "Page", last))
+        Dim year = PageCalls.CallForm(Site, Site.GetPage("/Setup/Holiday/HolidaySelector"), "HolidaySelectorDetail", "Year", "2031")
+        Assert.Contains("<td>12/25/2031</td>", year)
+        AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""HolidayDate"" >= '2031-01-01' AND ""HolidayDate"" < '2032-01-01'")
+        PageCalls.CallForm(Site, year, "CopyFedsHolidays")
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpHoliday"" WHERE ""HolidayDate"" = '2031-12-25'")))
         AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""Holiday"" = @p0", tag)
     End Sub
 

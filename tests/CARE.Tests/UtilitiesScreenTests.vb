@@ -172,7 +172,9 @@ Public Class UtilitiesScreenTests
     Public Sub UsersAreFoundAndTheirLocksCleared()
         Dim logon = NewUser(1, Nothing)
         ' The users' page renders its search (ShowSearch), which finds the user.
-        Assert.Contains(">" & logon & "</a>", CallForm(Site, Site.GetPage("/Utilities/User"), "User/Search", "UserName", logon))
+        Dim users = Site.GetPage("/Utilities/User")
+        Assert.Contains("<form data-call novalidate=""novalidate"" method=""get"" action=""/Utilities/User/Search"">", users)
+        Assert.Contains(">" & logon & "</a>", CallForm(Site, users, "User/Search", "UserName", logon))
         ' A logon in use is refused before the new user is saved (UserExists, called by care.js as the Add form names it).
         Dim add = Site.GetPage("/Utilities/User/Add")
         Assert.Equal("true", CallCheck(Site, add, "User/Create", "UserExists", "Logon", logon))
