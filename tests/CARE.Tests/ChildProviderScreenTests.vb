@@ -922,6 +922,8 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
         End Using
         Dim row = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(enrollment, "href=""([^""]+/Add/[^""]*)"">Add row<").Groups(1).Value))
+        ' Not asked while no rate book row is chosen: the action cannot answer without one.
+        Assert.Null(PageCalls.CallFill(Site, row, "RateBookDetailRate", "RateTypeID", rateType.ID.ToString(), "StartAge", "0", "StopAge", "5"))
         Dim rates = PageCalls.CallFill(Site, row, "RateBookDetailRate", "RateBookDetailID", detail.ID.ToString(), "RateTypeID", rateType.ID.ToString(), "StartAge", "0", "StopAge", "5")
         Assert.Contains("""FullTimeRate"":40", rates)
         Assert.Contains("""PartTimeRate"":25", rates)

@@ -66,13 +66,16 @@ Friend Module PageCalls
         Return site.Post(action, Fields(form, changes).ToArray())
     End Function
 
-    ''' <summary>The answer that fills the page's element whose data-fill holds part, asked with its form's fields (and data-with) as care.js asks.</summary>
+    ''' <summary>The answer that fills the page's element whose data-fill holds part, asked with its form's fields (and data-with) as care.js asks;
+    ''' Nothing where a field its data-when names is empty (not asked).</summary>
     Function CallFill(site As SiteFixture, page As String, part As String, ParamArray changes As String()) As String
         Dim el = Regex.Match(page, "<(select|input|span) [^>]*data-fill=""(?<url>[^""]*" & Regex.Escape(WebUtility.HtmlEncode(part)) & "[^""]*)""[^>]*>")
         Assert.True(el.Success, "no data-fill for " & part)
         Dim form = Regex.Matches(page, "<form [^>]*>.*?</form>", RegexOptions.Singleline).Cast(Of Match)().First(Function(f) f.Index < el.Index AndAlso el.Index < f.Index + f.Length)
         Dim map = Regex.Match(el.Value, "data-with='([^']*)'").Groups(1).Value
-        Dim list = Mapped(Fields(form, changes), If(map = "", Nothing, Newtonsoft.Json.Linq.JObject.Parse(WebUtility.HtmlDecode(map))))
+        Dim given = Fields(form, changes)
+        If Regex.Match(el.Value, "data-when=""([^""]*)""").Groups(1).Value.Split({" "c}, StringSplitOptions.RemoveEmptyEntries).Any(Function(f) given.IndexOf(f) < 0 OrElse given(given.IndexOf(f) + 1) = "") Then Return Nothing
+        Dim list = Mapped(given, If(map = "", Nothing, Newtonsoft.Json.Linq.JObject.Parse(WebUtility.HtmlDecode(map))))
         Dim url = WebUtility.HtmlDecode(el.Groups("url").Value)
         If el.Value.Contains(" data-get") Then Return site.GetPage(Query(url, list))
         Return site.Post(url, list.ToArray())

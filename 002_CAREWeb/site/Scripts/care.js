@@ -18,7 +18,8 @@
 //    of its form that data-on names (space-separated) changes: a list's (or datalist's) choices from the answer's items
 //    (or a dictionary's keys and values, or pairs of value and text; options it writes are put in as they are), or its
 //    choice from a value, a field's value or a block's content from the answer, or from its key data-key. data-get,
-//    data-with as for checks.
+//    data-with as for checks; data-when names the fields (space-separated) without whose value the fill is not asked.
+//    A field that a fill sets fills what depends on it in turn.
 // 5. A form that a fragment brought (opened in place) names its own rules in data-rules, checked with the page's.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
@@ -260,8 +261,9 @@ var care = (function () {
     // Fills an element marked data-fill from its action's answer.
     function fill(el) {
         var form = el.form || el.closest("form");
+        if (form && (el.getAttribute("data-when") || "").split(/\s+/).some(function (f) { return f && !(fieldValues(form, f) || [""])[0]; })) return;
         ask(el.getAttribute("data-fill"), el.hasAttribute("data-get"), form, null, JSON.parse(el.getAttribute("data-with") || "{}"), function (a, status) {
-            var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a;
+            var key = el.getAttribute("data-key"), v = key && a && typeof a === "object" ? a[key] : a, was = el.value;
             if (typeof v === "string" && /^\/Date\((-?\d+)\)\/$/.test(v)) { var d = new Date(+/-?\d+/.exec(v)[0]); v = (d.getMonth() + 1) + "/" + d.getDate() + "/" + d.getFullYear(); }
             if (status >= 400) return show(form || el, [outcome(status, "", typeof a === "string" ? a : "")], "errors");
             if (el.tagName === "SELECT" && v !== null && v !== undefined && typeof v !== "object" && !/^\s*</.test(String(v))) { if ([].some.call(el.options, function (o) { return o.value === String(v); })) el.value = v; }
@@ -282,6 +284,7 @@ var care = (function () {
             } else if (/^(INPUT|TEXTAREA)$/.test(el.tagName)) el.value = v === null || v === undefined ? "" : typeof v === "object" ? JSON.stringify(v) : String(v);
             else if (typeof v === "string" && /^\s*</.test(v)) el.innerHTML = v;
             else el.textContent = typeof v === "string" ? v : outcome(status, "application/json", JSON.stringify(v));
+            if (/^(INPUT|SELECT|TEXTAREA)$/.test(el.tagName) && el.value !== was) el.dispatchEvent(new Event("change", { bubbles: true }));
         });
     }
 

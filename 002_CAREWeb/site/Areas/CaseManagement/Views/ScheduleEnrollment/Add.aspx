@@ -15,7 +15,7 @@
 <% Next %>
 </table>
 <p><label for="StartAge">Rate book row's ages</label> <input type="text" id="StartAge" name="StartAge" /> <label for="StopAge">to</label> <input type="text" id="StopAge" name="StopAge" />
-   Its rates: <span data-fill="<%= Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)}) %>" data-get="data-get" data-on="RateBookDetailID RateTypeID StartAge StopAge" data-with='{"RatetypeID":"RateTypeID"}'></span>
+   Its rates: <span data-fill="<%= Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)}) %>" data-get="data-get" data-on="RateBookDetailID RateTypeID StartAge StopAge" data-when="RateBookDetailID RateTypeID StartAge StopAge" data-with='{"RatetypeID":"RateTypeID"}'></span>
    <label for="ProgramFamilyFeeSchedule">Program's family fee schedule</label> <input type="text" id="ProgramFamilyFeeSchedule" readonly="readonly" data-fill="<%= Url.Action("ProgramFamilyFeeSchedule", "Schedule", New With {.id = CType(Nothing, Object)}) %>" data-get="data-get" data-on="ProgramID" data-key="familyFeeSchedule" /></p>
 <input type="submit" value="Save" />
 </form>
