@@ -793,11 +793,17 @@ Public Class ChildProviderScreenTests
         Dim add = Site.GetPage(path & "Add" & parent)
         Assert.Contains("name=""ProviderID"" type=""text"" value=""" & providerID & """", add)
         Assert.Contains("name=""SubmitFromAdd"" type=""hidden"" value=""True""", add)
+        ' A ticked Compliance Entry is sent alone (its hidden false held back), as Create reads it.
+        Assert.Contains("querySelector(""input[type=hidden][name=ComplianceEntry]"").disabled = box.checked", add)
         Dim fields = {"ProviderID", providerID.ToString(), "SpecialistID", "", "DueDate", "05/01/2027", "CompletionDate", "", "Description", text,
                       "ComplianceEntry", "false", "SubmitFromAdd", "True", "SelectTasks", ""}
         Assert.Contains("You must select a specialist.", Site.Post(path & "Create" & parent, fields))
         fields(3) = specialist.ID.ToString()
         Dim id = CInt(Regex.Match(Site.Post(path & "Create" & parent, fields), "ProviderReminder/Update/(\d+)").Groups(1).Value)
+        Dim compliance = CInt(Regex.Match(Site.Post(path & "Create" & parent, fields.Select(Function(v, i) If(i = 11, "true", v)).ToArray()), "ProviderReminder/Update/(\d+)").Groups(1).Value)
+        Using db As New CAREEntities
+            Assert.True(db.ProviderReminders.Single(Function(r) r.ID = compliance).ComplianceEntry)
+        End Using
         fields(7) = "06/01/2027" : fields(13) = "False"
         Assert.Contains("successfully updated", Site.Post(path & "Update/" & id & parent, fields))
         Assert.Contains("<td>6/1/2027</td><td>" & text & "</td>", Site.GetPage("/CaseManagement/Provider/Reminder/" & providerID))
