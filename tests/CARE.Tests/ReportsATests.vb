@@ -129,6 +129,8 @@ Public Class ReportsATests
         AssertPdf(Report("/Reports/AttendanceBreakdownReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T)
         AssertPdf(Report("/Reports/AttendanceSummaryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "1.75")
         AssertPdf(Report("/Reports/AverageDailyAttendanceReport/DisplayReport", criteria), "Program " & T, "1.00")
+        ' The dates that the report converts are refused empty on its page.
+        Assert.Contains("name=""StartDate"" data-required=""data-required""", Page("/Reports/AverageDailyAttendanceReport"))
     End Sub
 
     ''' <summary>Beside the world's Monday–Friday child, a Monday/Wednesday/Friday one made on the child and schedule screens;
@@ -403,6 +405,8 @@ Public Class ReportsATests
 
     <Fact>
     Public Sub J119_J120_CCB18DetailAndCD9400()
+        ' The year and month that both forms parse are refused empty on the page.
+        Assert.Equal(2, Regex.Matches(Page("/Reports/CCB18Report"), "name=""Month"" data-required=""data-required""").Count)
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
         ' The CCB-18 form itself shows the header values posted with it and the comments of the division's saved header.
         ' Each header is opened from its report's page (the division's ModifyHeader) and saved with that page's form.

@@ -540,7 +540,10 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J160_BulkNoticesAndSignature()
         ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.
-        Assert.Contains("name=""CalledFrom"" value=""ARAging""", Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging"))
+        Dim bulk = Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging")
+        Assert.Contains("name=""CalledFrom"" value=""ARAging""", bulk)
+        ' The termination filters come with one of the values that Bulk converts (0 both, 1 active, 2 terminated).
+        Assert.Contains("<select id=""ShowTerminated"" name=""ShowTerminated""><option value=""0"">Both</option><option value=""1"">Active</option>", bulk)
         AssertPdf(Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026",
                        "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
                        "GivenDate", "03/31/2026", "NOAText", "Owed " & T, "DelinquentFee", "true", "Mailed", "true"), "Pat Fam" & T, "Owed " & T)

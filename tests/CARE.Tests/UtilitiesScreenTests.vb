@@ -380,7 +380,10 @@ Public Class UtilitiesScreenTests
         Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
         Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
-            Assert.Contains("<td>" & fromID & "</td><td>" & toID & "</td>", Site.GetPage("/Utilities/ProgramTransfer"))
+            Dim page = Site.GetPage("/Utilities/ProgramTransfer")
+            Assert.Contains("<td>" & fromID & "</td><td>" & toID & "</td>", page)
+            ' The date the transfer takes is refused empty on the page.
+            Assert.Contains("data-required=""data-required"" id=""EffectiveDate"" name=""EffectiveDate""", page)
             Assert.Contains("""result"":true", Site.Post("/Utilities/ProgramTransfer/Transfer", "EffectiveDate", "2026-12-01", "IncludeFuture", "false"))
         Finally
             Site.Post("/Utilities/ProgramTransfer/Delete/" & pairID.ToString() & "?parentId=0")

@@ -11,10 +11,14 @@
         <p><label for="NumberOfDays">NumberOfDays</label> <input type="text" id="NumberOfDays" name="NumberOfDays" value="<%= ViewData("DaysPastNOAEfffectiveDate") %>" /></p>
         <p><label for="PrintAddress">PrintAddress</label> <input type="text" id="PrintAddress" name="PrintAddress" value="<%= ViewData("PrintAddress") %>" /></p>
     <% For Each f In {"DivisionID", "FamilyID", "SpecialistID", "ProgramGroupID", "ProgramID", "ProviderID", "StartDate", "StopDate", "SortBy",
-                      "FamilyTerminationStatus", "ChildTerminationStatus", "ShowTerminated", "AgencyOwnedCenter", "Language", "RequiredDocumentIDList",
+                      "AgencyOwnedCenter", "Language", "RequiredDocumentIDList",
                       "AgingCategory", "DataSource", "GroupBy", "FamilyBalance", "TANF", "Void", "FamilyTermDateFrom", "FamilyTermDateTo",
                       "NOADate", "GivenDate", "NOAText", "ActionJustification", "OtherText", "TrackingNumber", "ActionName"} %>
         <p><label for="<%= f %>"><%= f %></label> <input type="text" id="<%= f %>" name="<%= f %>" /></p>
+    <% Next %>
+    <% ' The termination filters, as DisplayNOABulk reads them (Convert.ToByte, its Select Case's choices).
+       For Each f In {"FamilyTerminationStatus", "ChildTerminationStatus", "ShowTerminated"} %>
+        <p><label for="<%= f %>"><%= f %></label> <select id="<%= f %>" name="<%= f %>"><option value="0">Both</option><option value="1">Active</option><option value="2">Terminated</option></select></p>
     <% Next %>
     <% For Each f In {"InitialApproval", "Denied", "Change", "PaymentChange", "DelinquentFee", "Terminated", "Determination", "Referral", "Ineligibility",
                       "ReqRcpt", "ReqChange", "Checklist", "Recertification", "Mailed", "Given", "CertifiedMail", "OtherDistribution",
