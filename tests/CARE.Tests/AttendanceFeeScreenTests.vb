@@ -276,6 +276,8 @@ Public Class AttendanceFeeScreenTests
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
         Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
+        ' With no default invoice date (DefaultInvoiceDate 0) the field opens empty, not as the least date.
+        Assert.Contains("<input name=""InvoiceDate"" value="""" />", Site.GetPage("/FamilyFee/FamilyFeeQueue"))
         Dim queue = Sub() AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
                                                     d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         queue()
