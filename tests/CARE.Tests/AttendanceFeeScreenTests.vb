@@ -183,6 +183,9 @@ Public Class AttendanceFeeScreenTests
         ' The child's and the provider's names beside their IDs.
         Assert.Contains("""name"":""Kim Child", PageCalls.CallFill(Site, page, "ChildName", "ChildID", d.ChildID.ToString()))
         Assert.Contains("""name"":""Provider ", PageCalls.CallFill(Site, page, "providerName", "ProviderID", d.ProviderID.ToString()))
+        ' The provider's name fills once the child's fill has set Provider ID: a field a fill sets is changed, so what is on it fills.
+        Assert.Matches("<input name=""ProviderID"" data-fill=""[^""]*/ChildProviderInfo""[^>]*data-on=""ChildID""", page)
+        Assert.Contains("el.value !== was) el.dispatchEvent(new Event(""change""", Site.GetPage("/Scripts/care.js"))
     End Sub
 
     <Fact>
@@ -273,6 +276,8 @@ Public Class AttendanceFeeScreenTests
     Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
         Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
+        ' With no default invoice date (DefaultInvoiceDate 0) the field opens empty, not as the least date.
+        Assert.Contains("<input name=""InvoiceDate"" value="""" />", Site.GetPage("/FamilyFee/FamilyFeeQueue"))
         Dim queue = Sub() AttendanceFeeData.Execute("SELECT ""spCalc""(""criOption"" => 3, ""criFamilyID"" => @p0, ""criStartDate"" => @p1, ""criStopDate"" => @p2, ""criUserID"" => 1), ""spAR_InsertFee""(""criFamilyID"" => @p0, ""criUserID"" => 1)",
                                                     d.FamilyID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         queue()
