@@ -163,7 +163,9 @@ var care = (function () {
                 if (r.responseURL && r.responseURL !== new URL(url, location.href).href) history.replaceState(null, "", r.responseURL);
                 document.open(); document.write(text); document.close(); return;
             }
-            var fragment = ok && /^\s*</.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
+            // An answer of a list's choices only (the options that the inactive date's update gives back) is no message: the action is done.
+            var choices = ok && /^\s*(<option\b[^>]*>[^<]*<\/option>\s*)+$/i.test(text);
+            var fragment = ok && !choices && /^\s*</.test(text), message = choices ? "Done." : fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
             // Fields (not a form or list of their own) that a form's button brings are the form's: they go in before its buttons,
             // in place of its fields of the same names (a count of its lines).
             var part = document.createElement("div");
