@@ -509,7 +509,7 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>Certification and eligibility dates: a certification that stops before it starts is refused, and so is
-    ''' an eligibility the family already holds; valid ones are saved.</summary>
+    ''' an eligibility the family already holds for the period, added or edited; valid ones are saved.</summary>
     <Fact>
     Public Sub CertificationAndEligibilityDatesAreChecked()
         Dim id = AddFamily("Cert" & TestData.UniqueText())
@@ -521,8 +521,12 @@ Public Class FamilyScreenTests
         Dim eligibility = CInt(Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Test eligibility', 'TE') RETURNING ""EligibilityID"""))
         Dim path = "/CaseManagement/Family/" & id & "/Eligibility/Create"
         Assert.Contains("Stop date must be on or after start date.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "02/01/2026", "StopDate", "01/01/2026"))
-        Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026")
+        Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026", "StopDate", "06/30/2026")
+        Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "07/01/2026")
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
+        ' J025: the second period is refused with the rule's message when an Edit makes it overlap the first.
+        Dim later = Sql("SELECT ""FamilyEligibilityID"" FROM ""tlnkFamilyEligibility"" WHERE ""StopDate"" IS NULL AND ""FamilyID"" = " & id).ToString()
+        Assert.Contains("The family has already been assigned this eligibility.", Site.Post("/CaseManagement/Family/" & id & "/Eligibility/Update/" & later, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "06/01/2026"))
     End Sub
 
     ''' <summary>A family reminder: added from its Add form (which tells Create it came from there), changed and deleted.</summary>

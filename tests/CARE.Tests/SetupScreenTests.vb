@@ -279,7 +279,8 @@ Public Class SetupScreenTests
     End Sub
 
     ''' <summary>J312: the rate book page opens a new detail, its new rate sheet and the detail saved from it in place
-    ''' (data-call), each a fragment carrying its rules and forms; the saved detail is deleted from its own form.</summary>
+    ''' (data-call), each a fragment carrying its rules and forms; the saved detail is deleted from its own form; a book
+    ''' from a provider keeps its name.</summary>
     <Fact>
     Public Sub RateBookDetailsOpenInPlaceWithTheirRules()
         Dim tag = TestData.UniqueText()
@@ -296,6 +297,9 @@ Public Class SetupScreenTests
         Dim setting = SendForm(saved, "RateBook/AdvanceSetting", True)
         SendForm(setting, "RateBook/UpdateRateBookDetail", True, "InactiveDate", "06/30/2036")
         Assert.Equal(#6/30/2036#, CDate(AttendanceFeeData.Scalar($"SELECT ""InactiveDate"" FROM ""tblRateBookDetail"" WHERE ""RateBookDetailID"" = {detailID}")))
+        ' A book from a provider is saved under the name typed (the view is handed it as ProviderName).
+        Dim named = SendForm(SendForm(Site.GetPage("/Setup/RateBook"), "RateBook/RateBookFromProvider", True, "NewRateBook", "true", "RateBookName", "Provider " & tag), "RateBook/SaveRateBook", True)
+        Assert.Equal("Provider " & tag, AttendanceFeeData.Scalar($"SELECT ""RateBookName"" FROM ""tblRateBook"" WHERE ""RateBookID"" = {Regex.Match(named, "\d+").Value}").ToString())
         Assert.Contains("""validate"":true", SendForm(saved, "RateBook/DeleteDetailRate", True))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
     End Sub

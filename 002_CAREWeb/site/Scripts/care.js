@@ -112,6 +112,8 @@ var care = (function () {
             return Object.keys(o).filter(function (k) { return simple(o[k]) ? o[k] !== "" : !Array.isArray(o[k]); })
                 .map(function (k) { return k + ": " + (simple(o[k]) ? o[k] : Object.keys(o[k]).map(function (j) { return o[k][j]; }).filter(simple).join(", ")); }).join(", ") || "Done.";
         }
+        // A list's choices only (the options that the inactive date's update gives back) are no message: the action is done.
+        if (/^\s*(<option\b[^>]*>[^<]*<\/option>\s*)+$/i.test(text)) return "Done.";
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
     }
 
@@ -163,9 +165,7 @@ var care = (function () {
                 if (r.responseURL && r.responseURL !== new URL(url, location.href).href) history.replaceState(null, "", r.responseURL);
                 document.open(); document.write(text); document.close(); return;
             }
-            // An answer of a list's choices only (the options that the inactive date's update gives back) is no message: the action is done.
-            var choices = ok && /^\s*(<option\b[^>]*>[^<]*<\/option>\s*)+$/i.test(text);
-            var fragment = ok && !choices && /^\s*</.test(text), message = choices ? "Done." : fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
+            var fragment = ok && /^\s*<(?!option\b)/i.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
             // Fields (not a form or list of their own) that a form's button brings are the form's: they go in before its buttons,
             // in place of its fields of the same names (a count of its lines).
             var part = document.createElement("div");
