@@ -328,7 +328,8 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     ''' <summary>J080: the receipt lists the family's programs and opens a new invoice for it; an invoice of the receipt takes an
-    ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice).</summary>
+    ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice): the invoice
+    ''' list shows each applied, and each lowers the family's balance once posted.</summary>
     <Fact>
     Public Sub J080_TheReceiptsInvoicesTakeTheAmountAppliedAndItsProgramsAndNewInvoiceOpen()
         Dim d As New AttendanceFeeData
@@ -344,6 +345,9 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""amountRemaining"":5", PageCalls.CallButton(Site, invoices, "SaveInvoice", "SaveDetail", "amountApplied", "5"))
         Assert.Contains("""isNew"":true", PageCalls.CallForm(Site, Site.GetPage(Button(screen, "Invoices") & "?" & receipt), "UpdateInvoice", "AppliedAmount", "20"))
         Assert.Equal(3, Count("SELECT count(*) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0 AND ""InvoiceID"" = @p1", d.FamilyID, invoice))
+        Assert.Equal("$75.00", Value(Site.GetPage(Button(screen, "Invoices") & "?" & receipt), "applied"))
+        Site.Post(Button(screen, "Post"), "DivisionID", "1", "UserID", "1")
+        Assert.Equal(9D, d.Balance())
     End Sub
 
     <Fact>
@@ -503,7 +507,7 @@ Public Class AttendanceFeeCalculationTests
         Assert.Equal(172D, d.Balance()) ' 84 for March, 22 April weekdays at 4
         AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', (SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = '02'), NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
         Dim applied = AttendanceFeeData.Row("SELECT sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p1), sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p2) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0", d.FamilyID, march, april)
-        Assert.Equal({84D, 16D}, {CDec(applied(0)), CDec(applied(1))})
+        Assert.Equal({-84D, -16D}, {CDec(applied(0)), CDec(applied(1))})
         Assert.Equal(0D, CDec(AttendanceFeeData.Scalar("SELECT * FROM ""sfrmCashReceiptEntry_TransactionAmountRemaining""(@p0, @p1, 100)", d.FamilyID, "R" & d.FamilyID)))
         AttendanceFeeData.Execute("SELECT ""spAR_InsertReceipt""(NULL, 1)")
         Assert.Equal(72D, d.Balance())

@@ -84,7 +84,7 @@ BEGIN
     INSERT INTO "tblCashReceiptResult" ("InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
     VALUES (inv, fam, prog, prov, '2026-02-10', tt2, pm,
-        'R__T__', 'Receipt __T__', 40, 40, 1, now());
+        'R__T__', 'Receipt __T__', 40, -40, 1, now());
     INSERT INTO "tlkpTimeSheetStatus" ("TimeSheetStatus", "TimeSheetStatusCode", "TimeSheetStatusInactive")
     VALUES ('Received __T__', 'R', false) RETURNING "TimeSheetStatusID" INTO tss;
     INSERT INTO "tblTimeSheet" ("ScheduleID", "ChildID", "ProviderID", "ProgramID", "StartDate", "StopDate", "DateCreated", "UserID")

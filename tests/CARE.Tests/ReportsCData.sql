@@ -105,7 +105,7 @@ BEGIN
     INSERT INTO "tblCashReceiptResult" ("CashReceiptID", "InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
     SELECT (SELECT coalesce(max("CashReceiptID"), 0) FROM "tblCashReceiptResult") + i, inv, fam, prog, prov, '2026-02-10'::timestamp + i * interval '1 month',
-        tt, NULL, 'R__T__', 'Receipt __T__', 100, 60 + i, 1, now()
+        tt, NULL, 'R__T__', 'Receipt __T__', 100, -60 - i, 1, now()
     FROM generate_series(1, 2) i;
     INSERT INTO "tblFamilyPaymentPlanQueue" ("PaymentPlanQueueID", "FamilyID", "CreationDate", "EffectiveDate", "Description", "TotalAmount",
         "NumberOfPayments", "Void", "InvoiceIDs", "EntryDate")

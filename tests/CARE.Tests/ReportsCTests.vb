@@ -125,7 +125,7 @@ Public Class ReportsCTests
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", div.ToString(), "UserID", "1")
         Dim id = Sql("INSERT INTO ""tblCashReceiptResult"" (""CashReceiptID"", ""InvoiceID"", ""FamilyID"", ""ProgramID"", ""TransactionDate"", ""TransactionTypeID"", " &
                      """ReferenceNo"", ""PaymentAmount"", ""AppliedAmount"", ""UserID"") SELECT ""LedgerID"", ""InvoiceID"", ""FamilyID"", coalesce(""ProgramID"", 0), '2026-04-20', " &
-                     """TransactionTypeID"", ""ReferenceNo"", 10.10, 10.10, 1 FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam & " AND ""Total"" = -61 RETURNING ""CashReceiptID""")
+                     """TransactionTypeID"", ""ReferenceNo"", 10.10, -10.10, 1 FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam & " AND ""Total"" = -61 RETURNING ""CashReceiptID""")
         Dim texts = ReportsATests.Texts(Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", div.ToString(), "FamilyID", Fam.ToString(),
                                                "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026"))
         Assert.Contains("RECEIPT " & id & " No. 4/20/2026 12:00:00 DATE 10.1000 ", texts)

@@ -735,10 +735,13 @@ $$;
 
 ------------------------------------------------------------------------------------------------------------------
 -- Cash receipts. A receipt (family, reference number) is entered as working rows of tblCashReceiptResult, one per
--- invoice line (invoice, program, provider) it is applied to; spAR_InsertReceipt posts them to the ledger.
+-- invoice line (invoice, program, provider) it is applied to; spAR_InsertReceipt posts them to the ledger. A row holds
+-- the amount applied inverted, as the entry screen's own saves store it (a payment of 20 is -20): the invoice list shows
+-- it as applied (20), and the posting adds it to the invoice as it is, so that a payment lowers the balance.
 ------------------------------------------------------------------------------------------------------------------
 
--- The family's invoice lines with their posted balance and what unposted receipts apply to them.
+-- The family's invoice lines with their posted balance and what unposted receipts apply to them (a receipt's row holds
+-- 0 for a line of no program).
 CREATE OR REPLACE FUNCTION "CashReceiptEntry_InvoiceList"("criFamilyID" integer DEFAULT NULL,
     "criReferenceNumber" text DEFAULT NULL, "criZeroBalance" boolean DEFAULT NULL, "criDebug" boolean DEFAULT NULL)
 RETURNS TABLE ("CashReceiptID" integer, "InvoiceID" integer, "ProviderID" integer, "ProgramID" integer, "Description" text,
@@ -752,16 +755,16 @@ LANGUAGE sql STABLE AS $$
         GROUP BY l."InvoiceID", l."ProviderID", l."ProgramID"
     )
     SELECT (SELECT min(r."CashReceiptID") FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID" AND r."ReferenceNo" = "criReferenceNumber"
-                AND r."InvoiceID" = inv."InvoiceID" AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"),
-           inv."InvoiceID", inv."ProviderID", inv."ProgramID", inv.descr, inv.idate, inv.balance, coalesce(o.amount, 0), coalesce(a.amount, 0),
+                AND r."InvoiceID" = inv."InvoiceID" AND r."ProgramID" = coalesce(inv."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"),
+           inv."InvoiceID", inv."ProviderID", inv."ProgramID", inv.descr, inv.idate, inv.balance, -coalesce(o.amount, 0), -coalesce(a.amount, 0),
            a.amount IS NOT NULL
     FROM inv
     LEFT JOIN LATERAL (SELECT sum(r."AppliedAmount") AS amount FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID"
                        AND r."ReferenceNo" IS DISTINCT FROM "criReferenceNumber" AND r."InvoiceID" = inv."InvoiceID"
-                       AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID") o ON true
+                       AND r."ProgramID" = coalesce(inv."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID") o ON true
     LEFT JOIN LATERAL (SELECT sum(r."AppliedAmount") AS amount FROM "tblCashReceiptResult" r WHERE r."FamilyID" = "criFamilyID"
                        AND r."ReferenceNo" = "criReferenceNumber" AND r."InvoiceID" = inv."InvoiceID"
-                       AND r."ProgramID" IS NOT DISTINCT FROM inv."ProgramID" AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"
+                       AND r."ProgramID" = coalesce(inv."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM inv."ProviderID"
                        HAVING count(*) > 0) a ON true
     WHERE coalesce("criZeroBalance", false) OR inv.balance <> 0 OR a.amount IS NOT NULL
     ORDER BY inv.idate, inv."InvoiceID", inv."ProgramID"
@@ -789,7 +792,7 @@ BEGIN
             AND "InvoiceID" = "criInvoiceID" AND ("criProgramID" IS NULL OR "ProgramID" = "criProgramID")
             AND ("criProviderID" IS NULL OR "ProviderID" IS NOT DISTINCT FROM "criProviderID");
     END IF;
-    left_ := coalesce("criTransactionAmount", 0) - coalesce((SELECT sum("AppliedAmount") FROM "tblCashReceiptResult"
+    left_ := coalesce("criTransactionAmount", 0) + coalesce((SELECT sum("AppliedAmount") FROM "tblCashReceiptResult"
              WHERE "FamilyID" = "criFamilyID" AND "ReferenceNo" = "criReferenceNo"), 0);
     FOR line IN
         SELECT i.* FROM "CashReceiptEntry_InvoiceList"("criFamilyID", "criReferenceNo", false, false) i
@@ -803,7 +806,7 @@ BEGIN
             "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
         VALUES (line."InvoiceID", "criFamilyID", coalesce(line."ProgramID", 0), line."ProviderID", "criTransactionDate", "criTransactionTypeID",
             "criPaymentMethodID", "criReferenceNo", (SELECT t."TransactionType" FROM "tlkpTransactionType" t WHERE t."TransactionTypeID" = "criTransactionTypeID")
-            || ' ' || coalesce("criReferenceNo", ''), coalesce("criTransactionAmount", 0), amt, "criUserID", localtimestamp);
+            || ' ' || coalesce("criReferenceNo", ''), coalesce("criTransactionAmount", 0), -amt, "criUserID", localtimestamp);
         left_ := left_ - amt;
         n := n + 1;
         EXIT WHEN left_ <= 0 AND "criInvoiceID" IS NULL;
@@ -817,7 +820,7 @@ CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_TransactionAmountRemaining"("cr
     "criReferenceNumber" text DEFAULT NULL, "criTransactionAmount" numeric DEFAULT NULL)
 RETURNS TABLE ("AmountRemaining" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT coalesce("criTransactionAmount", 0) - coalesce(sum(r."AppliedAmount"), 0) FROM "tblCashReceiptResult" r
+    SELECT coalesce("criTransactionAmount", 0) + coalesce(sum(r."AppliedAmount"), 0) FROM "tblCashReceiptResult" r
     WHERE r."FamilyID" = "criFamilyID" AND r."ReferenceNo" = "criReferenceNumber"
 $$;
 
@@ -845,7 +848,7 @@ LANGUAGE sql AS $$
     INSERT INTO "tblCashReceiptResult" ("InvoiceID", "FamilyID", "ProgramID", "ProviderID", "TransactionDate", "TransactionTypeID",
         "PaymentMethodID", "ReferenceNo", "Description", "PaymentAmount", "AppliedAmount", "UserID", "EntryDate")
     VALUES ("criInvoiceID", "criFamilyID", coalesce("criProgramID", 0), "criProviderID", "criTransactionDate", "criTransactionTypeID",
-        "criPaymentMethodID", "criReferenceNo", "criDescription", coalesce("criTransactionAmount", 0), coalesce("criAppliedAmount", 0),
+        "criPaymentMethodID", "criReferenceNo", "criDescription", coalesce("criTransactionAmount", 0), -coalesce("criAppliedAmount", 0),
         "criUserID", localtimestamp)
     RETURNING 1
 $$;
@@ -875,7 +878,7 @@ CREATE OR REPLACE FUNCTION "CashReceiptEntry_IncompleteTransactions"("criUserID"
 RETURNS TABLE ("Incomplete" integer)
 LANGUAGE sql STABLE AS $$
     SELECT CASE WHEN EXISTS (SELECT 1 FROM "tblCashReceiptResult" r WHERE coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID"
-        GROUP BY r."FamilyID", r."ReferenceNo" HAVING max(r."PaymentAmount") <> sum(r."AppliedAmount")) THEN 1 ELSE 0 END
+        GROUP BY r."FamilyID", r."ReferenceNo" HAVING max(r."PaymentAmount") <> -sum(r."AppliedAmount")) THEN 1 ELSE 0 END
 $$;
 
 CREATE OR REPLACE FUNCTION "sfrmCashReceiptEntry_PostDivisionList"("criDivisionID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
@@ -886,7 +889,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Posts the user's receipts (every user's for 0) of the division to the ledger: each applied line lowers its
--- invoice by the amount applied; the working rows go.
+-- invoice by the amount applied (the row's inverted amount); the working rows go.
 CREATE OR REPLACE FUNCTION "spAR_InsertReceipt"("criDivisionID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
     WITH moved AS (
@@ -898,7 +901,7 @@ LANGUAGE sql AS $$
             "PostingTotal", "TransactionTypeID", "PaymentMethodID", "ReferenceNo", "Description", "Amount", "UserID", "Void",
             "QueueSubmissionDate", "PortalPayment")
         SELECT localtimestamp, batch."ID", m."InvoiceID", m."TransactionDate", m."FamilyID", nullif(m."ProgramID", 0), m."ProviderID",
-               -m."AppliedAmount", -m."AppliedAmount", m."TransactionTypeID", m."PaymentMethodID", m."ReferenceNo", m."Description",
+               m."AppliedAmount", m."AppliedAmount", m."TransactionTypeID", m."PaymentMethodID", m."ReferenceNo", m."Description",
                m."PaymentAmount", m."UserID", false, m."QueueSubmissionDate", m."PortalPayment"
         FROM moved m, batch WHERE m."AppliedAmount" <> 0 RETURNING 1)
     SELECT count(*)::integer FROM posted
@@ -1162,7 +1165,7 @@ RETURNS TABLE ("InvoiceID" integer, "InvoiceDate" timestamp, "ProgramID" integer
     "UnpostedBalance" numeric, "ProviderID" integer, "ProviderName" text, "Description" text, "AppliedToInvoiceDetail" boolean)
 LANGUAGE sql STABLE AS $$
     SELECT l."InvoiceID", min(l."InvoiceDate"), l."ProgramID", p."ProgramName", sum(l."Total"),
-           coalesce((SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID"
+           -coalesce((SELECT sum(r."AppliedAmount") FROM "tblCashReceiptResult" r WHERE r."InvoiceID" = l."InvoiceID"
                      AND r."ProgramID" = coalesce(l."ProgramID", 0) AND r."ProviderID" IS NOT DISTINCT FROM l."ProviderID"
                      AND r."ReferenceNo" IS DISTINCT FROM "criReferenceNumber"), 0),
            l."ProviderID", v."ProviderName", string_agg(DISTINCT l."Description", ', '),
@@ -1189,7 +1192,7 @@ RETURNS TABLE ("TransactionDate" timestamp, "CashReceiptID" integer, "AppliedAmo
     "AgencyCity" text, "AgencyState" text, "AgencyZip" text)
 LANGUAGE sql STABLE AS $$
     WITH receipt AS (
-        SELECT r."CashReceiptID" AS id, r."FamilyID", r."InvoiceID", r."TransactionDate", r."ReferenceNo", r."PaymentAmount", r."AppliedAmount", r."UserID"
+        SELECT r."CashReceiptID" AS id, r."FamilyID", r."InvoiceID", r."TransactionDate", r."ReferenceNo", r."PaymentAmount", -r."AppliedAmount" AS "AppliedAmount", r."UserID"
         FROM "tblCashReceiptResult" r
         UNION ALL
         SELECT -l."LedgerID", l."FamilyID", l."InvoiceID", l."InvoiceDate", l."ReferenceNo", l."Amount", -l."Total", l."UserID"

@@ -841,8 +841,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x.exp, x.name
 $$;
 
--- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice, by family (SortBy 0, 1) or
--- program (2), of the user (0: all).
+-- Cash receipts not yet posted (the receipt register): each receipt applied to an invoice (the amount applied, which
+-- its row holds inverted), by family (SortBy 0, 1) or program (2), of the user (0: all).
 CREATE OR REPLACE FUNCTION "srptCashReceiptRegister"("criDivisionID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0,
     "criSortBy" double precision DEFAULT 0)
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "TransactionDate" timestamp, "TransactionType" text,
@@ -850,7 +850,7 @@ RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" te
                "ProgramCode" text, "ProgramName" text, "UserName" text)
 LANGUAGE sql STABLE AS $$
     SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", r."TransactionDate", t."TransactionType", m."PaymentMethod",
-           r."InvoiceID", r."Description", r."AppliedAmount", r."ReferenceNo", p."ProgramCode", p."ProgramName", u."FirstName" || ' ' || u."LastName"
+           r."InvoiceID", r."Description", -r."AppliedAmount", r."ReferenceNo", p."ProgramCode", p."ProgramName", u."FirstName" || ' ' || u."LastName"
     FROM "tblCashReceiptResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID"
     LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = r."TransactionTypeID" LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = r."PaymentMethodID"
     LEFT JOIN "tblProgram" p ON p."ProgramID" = r."ProgramID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
@@ -866,7 +866,7 @@ RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" te
 LANGUAGE sql STABLE AS $$
     SELECT x.* FROM "srptCashReceiptRegister"("criDivisionID", "criUserID", 0) x
     JOIN "tblCashReceiptResult" r ON r."FamilyID" = x."FamilyID" AND r."InvoiceID" = x."InvoiceID" AND r."TransactionDate" = x."TransactionDate"
-    WHERE r."AppliedAmount" > r."PaymentAmount"
+    WHERE -r."AppliedAmount" > r."PaymentAmount"
        OR NOT EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."InvoiceID" = r."InvoiceID" AND l."FamilyID" = r."FamilyID")
 $$;
 
@@ -878,7 +878,7 @@ RETURNS TABLE ("CashReceiptID" integer, "FamilyID" integer, "PrimaryFirstName" t
                "AgencyCity" text, "AgencyState" text, "AgencyZip" text, "AgencyPhone" text)
 LANGUAGE sql STABLE AS $$
     SELECT r."CashReceiptID", f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."Address1", f."City", f."State", f."ZipCode",
-           r."TransactionDate", r."PaymentAmount", r."AppliedAmount", r."ReferenceNo", 'Invoice ' || r."InvoiceID" || ' ' || coalesce(r."Description", ''),
+           r."TransactionDate", r."PaymentAmount", -r."AppliedAmount", r."ReferenceNo", 'Invoice ' || r."InvoiceID" || ' ' || coalesce(r."Description", ''),
            u."FirstName" || ' ' || u."LastName", a."AgencyName", a."Address1", a."City", a."State", a."ZipCode", a."Phone"
     FROM "tblCashReceiptResult" r JOIN "tblFamily" f ON f."FamilyID" = r."FamilyID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
     LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
@@ -1084,7 +1084,7 @@ LANGUAGE sql STABLE AS $$
                                             "criProgramGroupID", "criProgramID", CASE WHEN "criDataSource" = 2 THEN 2 ELSE 1 END) x
                JOIN "tblProvider" p ON p."ProviderID" = x."ProviderID"
                WHERE coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1)),
-         r AS (SELECT rc."FamilyID", rc."AppliedAmount", rc."ReferenceNo", rc."TransactionDate",
+         r AS (SELECT rc."FamilyID", -rc."AppliedAmount" AS "AppliedAmount", rc."ReferenceNo", rc."TransactionDate",
                       row_number() OVER (PARTITION BY rc."FamilyID" ORDER BY rc."TransactionDate", rc."CashReceiptID") n
                FROM "tblCashReceiptResult" rc WHERE rc."TransactionDate" BETWEEN "criStartDate" AND "criStopDate")
     SELECT x."ChildID", min(c."FirstName"), min(c."LastName"), min(cl."ClassName"), coalesce(min(t."ProviderType"), ''),
