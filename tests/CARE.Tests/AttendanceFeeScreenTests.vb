@@ -407,16 +407,26 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal(0D, d.Balance())
     End Sub
 
-    ''' <summary>J083: a line added to the history asks its transaction type, which the ledger's key requires, and is stored under it.</summary>
+    ''' <summary>J083: the history offers its Add; a line added asks its transaction type, which the ledger's key requires, and is
+    ''' stored under it with an invoice of its own (number and date), whose Detail shows the line and whose Void voids it alone.</summary>
     <Fact>
-    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionType()
+    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionTypeAndInvoice()
         Dim d As New AttendanceFeeData
-        Dim add = Site.GetPage("/FamilyFee/FamilyFeeHistory/Add?familyID=" & d.FamilyID)
+        Dim march = d.PostMarchFees()
+        Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage(search), "href=""([^""]*/Add\?familyID=" & d.FamilyID & ")""").Groups(1).Value))
         Assert.Contains("name=""TransactionTypeID""", add)
         Dim feeType = AttendanceFeeData.Scalar("SELECT ""TransactionTypeID"" FROM ""tlkpTransactionType"" WHERE ""TransactionTypeCode"" = '01'").ToString()
         Dim careTime = AttendanceFeeData.Scalar("SELECT min(""CareTimeID"") FROM ""tlkpCareTime""").ToString()
         PageCalls.CallForm(Site, add, "/Create", "ChildID", d.ChildID.ToString(), "ProgramID", d.ProgramID.ToString(), "ProviderID", d.ProviderID.ToString(), "StartDate", "03/01/2025",
                            "StopDate", "03/31/2025", "CareTimeID", careTime, "RateTypeID", "2", "Rate", "4", "Units", "21", "Total", "84", "TransactionTypeID", feeType)
+        Assert.Equal(168D, d.Balance())
+        Dim line = AttendanceFeeData.Row("SELECT ""InvoiceID"", ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0 AND ""InvoiceID"" <> @p1", d.FamilyID, march)
+        Assert.Equal(Date.Today, CDate(line(1)))
+        Dim row = Regex.Match(Site.GetPage(search), "<tr class=""summary""><td>" & line(0).ToString() & "</td>.*?</tr>", RegexOptions.Singleline).Value
+        Assert.Contains("<td>03/31/2025</td>", Site.GetPage(WebUtility.HtmlDecode(Regex.Match(row, "href=""([^""]*/Detail[^""]*)""").Groups(1).Value)))
+        Dim voidForm = Regex.Match(row, "<form (?:data-call )?method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
         Assert.Equal(84D, d.Balance())
     End Sub
 

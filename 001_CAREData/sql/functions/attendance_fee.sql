@@ -1052,7 +1052,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."InvoiceID", l."InvoiceDate", l."TransactionTypeID"
 $$;
 
--- Written here because fee history needs it: the lines of one summary row.
+-- Written here because fee history needs it: the lines of one summary row (a line added by hand may have no description).
 CREATE OR REPLACE FUNCTION "FamilyFeeHistoryDetail"("criInvoiceID" integer DEFAULT NULL, "criInvoiceDate" timestamp DEFAULT NULL,
     "criTransactionTypeID" integer DEFAULT NULL, "criVoid" boolean DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
 RETURNS TABLE ("InvoiceID" integer, "TransactionType" text, "InvoiceDate" timestamp, "LedgerDate" timestamp, "ChildID" integer,
@@ -1060,7 +1060,7 @@ RETURNS TABLE ("InvoiceID" integer, "TransactionType" text, "InvoiceDate" timest
     "CareTime" text, "ReferenceNumber" text, "Description" text, "Units" numeric, "Rate" numeric, "Total" numeric)
 LANGUAGE sql STABLE AS $$
     SELECT l."InvoiceID", t."TransactionType"::text, l."InvoiceDate", l."LedgerDate", l."ChildID", coalesce(l."ProgramID", 0), l."ProviderID",
-           l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", ct."CareTime", l."ReferenceNo", l."Description", l."Units", l."Rate", l."Total"
+           l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", ct."CareTime", l."ReferenceNo", coalesce(l."Description", ''), l."Units", l."Rate", l."Total"
     FROM "FamilyFee_Ledger"("criDataSource") l LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID" LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
     LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"

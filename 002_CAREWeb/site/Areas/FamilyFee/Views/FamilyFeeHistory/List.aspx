@@ -1,6 +1,7 @@
 <%@ Page Title="Fee history" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Fee history</h2>
+    <% If Request("familyID") <> "" Then %><p><%= Html.ActionLink("Add a line", "Add", New With {.familyID = Request("familyID")})%></p><% End If %>
     <% Dim summary = TryCast(Model, IEnumerable(Of CAREData.FamilyFeeHistorySummaryItem))
        If summary Is Nothing Then
            Html.RenderPartial("ListContent", Model)
