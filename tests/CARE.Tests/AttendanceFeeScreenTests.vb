@@ -333,7 +333,8 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     ''' <summary>J080: the receipt lists the family's programs and opens a new invoice for it; an invoice of the receipt takes an
-    ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice).</summary>
+    ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice): the invoice
+    ''' list shows each applied, and each lowers the family's balance once posted.</summary>
     <Fact>
     Public Sub J080_TheReceiptsInvoicesTakeTheAmountAppliedAndItsProgramsAndNewInvoiceOpen()
         Dim d As New AttendanceFeeData
@@ -349,6 +350,9 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""amountRemaining"":5", PageCalls.CallButton(Site, invoices, "SaveInvoice", "SaveDetail", "amountApplied", "5"))
         Assert.Contains("""isNew"":true", PageCalls.CallForm(Site, Site.GetPage(Button(screen, "Invoices") & "?" & receipt), "UpdateInvoice", "AppliedAmount", "20"))
         Assert.Equal(3, Count("SELECT count(*) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0 AND ""InvoiceID"" = @p1", d.FamilyID, invoice))
+        Assert.Equal("$75.00", Value(Site.GetPage(Button(screen, "Invoices") & "?" & receipt), "applied"))
+        Site.Post(Button(screen, "Post"), "DivisionID", "1", "UserID", "1")
+        Assert.Equal(9D, d.Balance())
     End Sub
 
     <Fact>
@@ -408,16 +412,26 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal(0D, d.Balance())
     End Sub
 
-    ''' <summary>J083: a line added to the history asks its transaction type, which the ledger's key requires, and is stored under it.</summary>
+    ''' <summary>J083: the history offers its Add; a line added asks its transaction type, which the ledger's key requires, and is
+    ''' stored under it with an invoice of its own (number and date), whose Detail shows the line and whose Void voids it alone.</summary>
     <Fact>
-    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionType()
+    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionTypeAndInvoice()
         Dim d As New AttendanceFeeData
-        Dim add = Site.GetPage("/FamilyFee/FamilyFeeHistory/Add?familyID=" & d.FamilyID)
+        Dim march = d.PostMarchFees()
+        Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage(search), "href=""([^""]*/Add\?familyID=" & d.FamilyID & ")""").Groups(1).Value))
         Assert.Contains("name=""TransactionTypeID""", add)
         Dim feeType = AttendanceFeeData.Scalar("SELECT ""TransactionTypeID"" FROM ""tlkpTransactionType"" WHERE ""TransactionTypeCode"" = '01'").ToString()
         Dim careTime = AttendanceFeeData.Scalar("SELECT min(""CareTimeID"") FROM ""tlkpCareTime""").ToString()
         PageCalls.CallForm(Site, add, "/Create", "ChildID", d.ChildID.ToString(), "ProgramID", d.ProgramID.ToString(), "ProviderID", d.ProviderID.ToString(), "StartDate", "03/01/2025",
                            "StopDate", "03/31/2025", "CareTimeID", careTime, "RateTypeID", "2", "Rate", "4", "Units", "21", "Total", "84", "TransactionTypeID", feeType)
+        Assert.Equal(168D, d.Balance())
+        Dim line = AttendanceFeeData.Row("SELECT ""InvoiceID"", ""InvoiceDate"" FROM ""tblARLedger"" WHERE ""FamilyID"" = @p0 AND ""InvoiceID"" <> @p1", d.FamilyID, march)
+        Assert.Equal(Date.Today, CDate(line(1)))
+        Dim row = Regex.Match(Site.GetPage(search), "<tr class=""summary""><td>" & line(0).ToString() & "</td>.*?</tr>", RegexOptions.Singleline).Value
+        Assert.Contains("<td>03/31/2025</td>", Site.GetPage(WebUtility.HtmlDecode(Regex.Match(row, "href=""([^""]*/Detail[^""]*)""").Groups(1).Value)))
+        Dim voidForm = Regex.Match(row, "<form (?:data-call )?method=""post"" action=""([^""]*VoidTransaction)"">.*?</form>", RegexOptions.Singleline)
+        Assert.Contains("""result"":1", Site.Post(voidForm.Groups(1).Value, FormFields(voidForm.Value)))
         Assert.Equal(84D, d.Balance())
     End Sub
 
@@ -508,7 +522,7 @@ Public Class AttendanceFeeCalculationTests
         Assert.Equal(172D, d.Balance()) ' 84 for March, 22 April weekdays at 4
         AttendanceFeeData.Execute("SELECT ""sfrmCashReceiptEntry_AutoApply_NET""(@p0, '2025-05-10', (SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = '02'), NULL, @p1, 100, 1)", d.FamilyID, "R" & d.FamilyID)
         Dim applied = AttendanceFeeData.Row("SELECT sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p1), sum(""AppliedAmount"") FILTER (WHERE ""InvoiceID"" = @p2) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = @p0", d.FamilyID, march, april)
-        Assert.Equal({84D, 16D}, {CDec(applied(0)), CDec(applied(1))})
+        Assert.Equal({-84D, -16D}, {CDec(applied(0)), CDec(applied(1))})
         Assert.Equal(0D, CDec(AttendanceFeeData.Scalar("SELECT * FROM ""sfrmCashReceiptEntry_TransactionAmountRemaining""(@p0, @p1, 100)", d.FamilyID, "R" & d.FamilyID)))
         AttendanceFeeData.Execute("SELECT ""spAR_InsertReceipt""(NULL, 1)")
         Assert.Equal(72D, d.Balance())
