@@ -112,7 +112,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                             record = ProviderNonOperatinalDayRepository.CreateNonOpDays(record, classroomList)
                         End If
                     Else
-                        record.classroomID = classroomList(0)
+                        ' No classroom (empty) or All (0) is saved as none, as BindModel leaves it.
+                        record.classroomID = If(Val(classroomList(0)) = 0, Nothing, classroomList(0))
 
                         If (isSearchStopDateSet) Then
                             record = ProviderNonOperatinalDayRepository.CreateRangedHolidays(record, form("StopDate"))
