@@ -548,7 +548,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>J063's checks: paid non-operational days in the projection year beyond the maximum are refused by date, and a
-    ''' paid day on the Add form (ValidateNonOpDays, before it saves), an unpaid one not.</summary>
+    ''' paid day on the Add form (ValidateNonOpDays, before it saves), an unpaid one not; the Add form saves a range of days.</summary>
     <Fact>
     Public Sub NonOperationalDaysBeyondTheLimitAreRefused()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -567,6 +567,9 @@ Public Class ChildProviderScreenTests
                             Assert.Equal("1", PageCalls.CallCheck(Site, add, "Create", "ValidateNonOpDays", "NonOperationalDate", "03/02/2027").Trim())
                         End Sub)
                 End Sub))
+        ' The Add form saves each day of its range (StopDate), with no classroom (ClassroomID left empty), and shows the last.
+        Assert.Contains("11/3/2027", PageCalls.CallForm(Site, add, "Create", "NonOperationalDate", "11/01/2027", "StopDate", "11/03/2027", "Description", "Closed"))
+        Assert.Contains("11/2/2027</td><td></td><td></td><td>Closed", Site.GetPage("/CaseManagement/ProviderNonOperationalDay/NonOpDaysListContent?parentId=" & providerID))
     End Sub
 
     ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them; the
