@@ -195,6 +195,15 @@ Public Class PaymentScreenTests
         Dim before = CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}"))
         Assert.Contains("""result"":true", PageCalls.CallButton(Site, Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria), "/Hold", "DeleteDetail"))
         Assert.Equal(before - 1, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
+        ' More than a page (21 months of the fixed payment): the list's Next page form opens page 2, whose rows' actions work.
+        PaymentCase.Scalar($"DO $$DECLARE m timestamp; BEGIN FOR m IN SELECT generate_series(timestamp '2026-12-01', '2028-08-01', interval '1 month') LOOP
+            PERFORM ""spCalc_FixedPayments""(""criUserID"" => 1, ""criProviderID"" => {c.Provider}, ""criChildID"" => {c.Child}, ""criStartDate"" => m, ""criStopDate"" => m + interval '1 month - 1 day');
+            PERFORM ""spSubmit_FixedPayments""(""criControlNumber"" => 'N{c.Child}', ""criProviderID"" => {c.Provider}, ""criChildID"" => {c.Child}, ""criUserID"" => 1); END LOOP; END$$")
+        Dim page2 = PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria), "ShowDetailPage")
+        Assert.Contains("; page 2 of 2.", page2)
+        before = CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}"))
+        Assert.Contains("""result"":true", PageCalls.CallForm(Site, page2, "DeleteBulk"))
+        Assert.Equal(before - 1, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child}")))
     End Sub
 
     <Fact>
