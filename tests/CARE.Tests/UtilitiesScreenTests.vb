@@ -379,7 +379,8 @@ Public Class UtilitiesScreenTests
         Sql("INSERT INTO ""tlnkChildProgram"" (""ChildID"", ""ProgramID"", ""StartDate"") VALUES (@p0, @p1, '2026-01-01')", childID, fromID)
         ' The pair's form shows the two programs' names as their IDs are typed.
         Assert.Contains("""newProgramName"":""Program ", Site.Fill(Site.GetPage("/Utilities/ProgramTransfer/Add"), "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString()))
-        Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString())
+        ' The saved pair's page leads back to the transfer screen, where the Transfer form is.
+        Assert.Contains("<a href=""/Utilities/ProgramTransfer"">Back to the list</a>", Site.Post("/Utilities/ProgramTransfer/Create?parentId=0", "ProgramIDOriginal", fromID.ToString(), "ProgramIDNew", toID.ToString()))
         Dim pairID = Sql("SELECT ""ProgramTransferID"" FROM ""tblProgramTransfer"" WHERE ""ProgramIDOriginal"" = @p0", fromID)
         Try
             Dim page = Site.GetPage("/Utilities/ProgramTransfer")
