@@ -919,8 +919,8 @@ Public Class ChildProviderScreenTests
                                              ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
     End Function
 
-    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row fills the rates
-    ''' of its rate book row for the rate type and ages (RateBookDetailRate).</summary>
+    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row's rate fields fill
+    ''' from its rate book row's rates for the rate type and ages (RateBookDetailRate).</summary>
     <Fact>
     Public Sub EnrollmentOpensTheRowChoiceAndANewRowFillsItsRateBookRates()
         Dim scheduleID = NewScheduleOfANewChild()
@@ -946,6 +946,8 @@ Public Class ChildProviderScreenTests
         Dim rates = PageCalls.CallFill(Site, row, "RateBookDetailRate", "RateBookDetailID", detail.ID.ToString(), "RateTypeID", rateType.ID.ToString(), "StartAge", "0", "StopAge", "5")
         Assert.Contains("""FullTimeRate"":40", rates)
         Assert.Contains("""PartTimeRate"":25", rates)
+        ' The answer fills the row's own rate fields, each from its key.
+        Assert.Matches("<input [^>]*data-key=""PartTimeRate""[^>]*name=""PartTimeRate""", row)
     End Sub
 
     ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task

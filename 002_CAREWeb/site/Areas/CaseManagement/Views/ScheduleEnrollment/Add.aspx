@@ -7,15 +7,18 @@
 <form method="post" action="<%= Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = If(ViewData("ScheduleDetailView"), 0), .action = "Create", .paymentTypeCode = ViewData("PaymentTypeCode")}) %>">
 <%= Html.Hidden("ScheduleID", ViewData("parentId")) %>
 <table>
-<% For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
-<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(ViewData(f), V(f))) %></td></tr>
+<% ' The rates fill from the chosen rate book row's rates for the rate type and ages (RateBookDetailRate), once all four have a value.
+   Dim RateFill = Function(f As String) If({"FullTimeRate", "PartTimeRate", "FullFeeRate"}.Contains(f), New Dictionary(Of String, Object) From {{"data-get", "data-get"}, {"data-key", f},
+       {"data-fill", Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)})},
+       {"data-on", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-when", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-with", "{""RatetypeID"":""RateTypeID""}"}}, New Dictionary(Of String, Object))
+   For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
+<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(ViewData(f), V(f)), RateFill(f)) %></td></tr>
 <% Next %>
 <% For Each f In {"Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee"} %>
 <tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.CheckBox(f, CBool(If(V(f), False))) %></td></tr>
 <% Next %>
 </table>
 <p><label for="StartAge">Rate book row's ages</label> <input type="text" id="StartAge" name="StartAge" /> <label for="StopAge">to</label> <input type="text" id="StopAge" name="StopAge" />
-   Its rates: <span data-fill="<%= Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)}) %>" data-get="data-get" data-on="RateBookDetailID RateTypeID StartAge StopAge" data-when="RateBookDetailID RateTypeID StartAge StopAge" data-with='{"RatetypeID":"RateTypeID"}'></span>
    <label for="ProgramFamilyFeeSchedule">Program's family fee schedule</label> <input type="text" id="ProgramFamilyFeeSchedule" readonly="readonly" data-fill="<%= Url.Action("ProgramFamilyFeeSchedule", "Schedule", New With {.id = CType(Nothing, Object)}) %>" data-get="data-get" data-on="ProgramID" data-key="familyFeeSchedule" /></p>
 <input type="submit" value="Save" />
 </form>
