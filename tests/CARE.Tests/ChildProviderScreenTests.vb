@@ -114,7 +114,8 @@ Public Class ChildProviderScreenTests
         Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
     End Sub
 
-    ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
+    ''' <summary>J008: a program is added on the child's program tab; a notice of action is generated for the child's family from
+    ''' the one template of its category.</summary>
     <Fact>
     Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
         Dim familyID = ChildProviderData.NewFamily()
@@ -131,7 +132,11 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
         End Using
         Dim typed = {"EffectiveDate", "01/01/2027", "NOACategoryCode", code}
+        ' A program is added to the child from the tab, which then lists it.
+        Dim programID = ChildProviderData.NewProgram()
+        Site.Post("/CaseManagement/Child/" & childID & "/Program/Create", "ChildID", childID.ToString(), "ProgramID", programID.ToString(), "StartDate", "01/01/2027")
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
+        Assert.Contains("<td>" & childID & "</td><td>" & programID & "</td><td>1/1/2027</td>", tab)
         Assert.Contains("""count"":1", PageCalls.CallButton(Site, tab, "ChildProgram/NOATemplateSelection", "ChildProgram/NOATemplateCount", typed))
         Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
         Dim templates = PageCalls.CallForm(Site, tab, "ChildProgram/NOATemplateSelection", typed)
