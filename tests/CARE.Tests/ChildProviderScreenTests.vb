@@ -114,7 +114,8 @@ Public Class ChildProviderScreenTests
         Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
     End Sub
 
-    ''' <summary>J008: a notice of action is generated for the child's family from the one template of its category.</summary>
+    ''' <summary>J008: a program is added on the child's program tab; a notice of action is generated for the child's family from
+    ''' the one template of its category.</summary>
     <Fact>
     Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
         Dim familyID = ChildProviderData.NewFamily()
@@ -131,7 +132,11 @@ Public Class ChildProviderScreenTests
             db.SaveChanges()
         End Using
         Dim typed = {"EffectiveDate", "01/01/2027", "NOACategoryCode", code}
+        ' A program is added to the child from the tab, which then lists it.
+        Dim programID = ChildProviderData.NewProgram()
+        Site.Post("/CaseManagement/Child/" & childID & "/Program/Create", "ChildID", childID.ToString(), "ProgramID", programID.ToString(), "StartDate", "01/01/2027")
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
+        Assert.Contains("<td>" & childID & "</td><td>" & programID & "</td><td>1/1/2027</td>", tab)
         Assert.Contains("""count"":1", PageCalls.CallButton(Site, tab, "ChildProgram/NOATemplateSelection", "ChildProgram/NOATemplateCount", typed))
         Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
         Dim templates = PageCalls.CallForm(Site, tab, "ChildProgram/NOATemplateSelection", typed)
@@ -922,8 +927,8 @@ Public Class ChildProviderScreenTests
                                              ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
     End Function
 
-    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row fills the rates
-    ''' of its rate book row for the rate type and ages (RateBookDetailRate).</summary>
+    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row's rate fields fill
+    ''' from its rate book row's rates for the rate type and ages (RateBookDetailRate).</summary>
     <Fact>
     Public Sub EnrollmentOpensTheRowChoiceAndANewRowFillsItsRateBookRates()
         Dim scheduleID = NewScheduleOfANewChild()
@@ -949,6 +954,8 @@ Public Class ChildProviderScreenTests
         Dim rates = PageCalls.CallFill(Site, row, "RateBookDetailRate", "RateBookDetailID", detail.ID.ToString(), "RateTypeID", rateType.ID.ToString(), "StartAge", "0", "StopAge", "5")
         Assert.Contains("""FullTimeRate"":40", rates)
         Assert.Contains("""PartTimeRate"":25", rates)
+        ' The answer fills the row's own rate fields, each from its key.
+        Assert.Matches("<input [^>]*data-key=""PartTimeRate""[^>]*name=""PartTimeRate""", row)
     End Sub
 
     ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task
