@@ -103,11 +103,14 @@ Public Class ReportsBTests
     <Fact>
     Public Sub J130_DetailPrintsCurrentDataOfASubmittedMonth()
         ' February submitted (moved to the history): its current data has no lines and prints, its history the child's.
+        ' Entry submits every day of the month: a Saturday without meals is no day meals were served (claim item 8), the site is item 6.
         Own()
+        Sql("INSERT INTO ""tblAttendance"" (""ChildID"", ""ProviderID"", ""AttendanceDate"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"") VALUES (" & Kid & ", " & Prov & ", '2026-02-07', false, false, false, false)")
         Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28')")
         Const criteria = "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&ClaimingMethod=1&DataSource="
         AssertPdf(Report("/Reports/ChildAndAdultCareFoodProgramReport/DisplayDetailReport", criteria & "1"), "Child & Adult Care Food Program Detail Report|Total:")
-        AssertPdf(Report("/Reports/ChildAndAdultCareFoodProgramReport/DisplayDetailReport", criteria & "2"), "Kid{T}, Kim \({Kid}\)|Lunch Base")
+        AssertPdf(Report("/Reports/ChildAndAdultCareFoodProgramReport/DisplayDetailReport", criteria & "2"), "Kid{T}, Kim \({Kid}\)|Lunch Base|Section 6. Approved sites|Section 8. Days meals were served")
+        Assert.Equal(2L, Sql("SELECT ""NumberOfDaysServiced"" FROM ""srptChildAndAdultCareFoodProgram""('2026-02-01', '2026-02-28', 1, " & Prov & ", 0, 0, 2)"))
     End Sub
 
     <Fact>

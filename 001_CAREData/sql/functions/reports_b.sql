@@ -1094,9 +1094,10 @@ $$;
 
 -- J130: the CACFP claim of a month from the attendance (archive with DataSource 2) of children not excluded from the
 -- food program, with the holidays and the providers' non-operational days left out when asked: children enrolled and
--- meals served (breakfast, lunch, supper, supplements) by category, days served, average daily participation, sites.
--- With criDetailReport 1, the lines behind them: section 6 the days served, 7 each child enrolled by category
--- (subsection 1 free, 2 reduced, 3 base), 10 each meal by meal and category (subsections 1–12), with their counts (0 where there are none).
+-- meals served (breakfast, lunch, supper, supplements) by category, days meals were served, average daily participation, sites.
+-- With criDetailReport 1, the lines behind them (the claim's items): section 6 each site (provider), 7 each child enrolled by
+-- category (subsection 1 free, 2 reduced, 3 base), 8 each day meals were served, 10 each meal by meal and category
+-- (subsections 1–12), with their counts (0 where there are none).
 CREATE OR REPLACE FUNCTION "srptChildAndAdultCareFoodProgram"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
     "criProgramID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1, "criExcludeHolidays" boolean DEFAULT false,
@@ -1110,7 +1111,7 @@ RETURNS TABLE ("EligibileFreeMeals" bigint, "EligibileReducedMeals" bigint, "Eli
 LANGUAGE sql STABLE AS $$
     WITH d AS (
         SELECT a."ChildID", a."ProviderID", a."AttendanceDate"::date dt, a."Breakfast", a."Lunch", a."Dinner", a."Snack", c."FamilyID",
-               "rptbFoodCategory"(c."FamilyID", a."AttendanceDate") cat
+               "rptbFoodCategory"(c."FamilyID", a."AttendanceDate") cat, a."Breakfast" OR a."Lunch" OR a."Dinner" OR a."Snack" meal
         FROM (SELECT "ChildID", "ProviderID", "AttendanceDate", "Breakfast", "Lunch", "Dinner", "Snack" FROM "tblAttendance" WHERE coalesce("criDataSource", 1) <> 2
               UNION ALL
               SELECT "ChildID", "ProviderID", "AttendanceDate", "Breakfast", "Lunch", "Dinner", "Snack" FROM "tblAttendanceHistory" WHERE "criDataSource" = 2) a
@@ -1130,10 +1131,12 @@ LANGUAGE sql STABLE AS $$
     s AS (
         SELECT count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'F') ef, count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'R') er,
                count(DISTINCT d."ChildID") FILTER (WHERE d.cat = 'B') eb, count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'F'), count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'R'), count(*) FILTER (WHERE d."Breakfast" AND d.cat = 'B'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'F'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'R'), count(*) FILTER (WHERE d."Lunch" AND d.cat = 'B'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'F'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'R'), count(*) FILTER (WHERE d."Dinner" AND d.cat = 'B'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'F'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'R'), count(*) FILTER (WHERE d."Snack" AND d.cat = 'B'),
-               count(DISTINCT d.dt) days, round(count(*)::numeric / nullif(count(DISTINCT d.dt), 0), 2) adp, count(DISTINCT d."ProviderID") sites FROM d),
+               count(DISTINCT d.dt) FILTER (WHERE d.meal) days, round(count(*) FILTER (WHERE d.meal)::numeric / nullif(count(DISTINCT d.dt) FILTER (WHERE d.meal), 0), 2) adp,
+               count(DISTINCT d."ProviderID") sites FROM d),
     lines AS (
-        SELECT 6 sec, 'Days served' secn, 0 sub, NULL::text subn, x.dt, NULL::integer "ChildID", NULL::integer "ProviderID", NULL::integer "FamilyID"
-        FROM (SELECT DISTINCT dt FROM d) x
+        SELECT DISTINCT 6 sec, 'Approved sites' secn, 0 sub, NULL::text subn, NULL::date dt, NULL::integer "ChildID", d."ProviderID", NULL::integer "FamilyID" FROM d
+        UNION ALL
+        SELECT DISTINCT 8, 'Days meals were served', 0, NULL::text, d.dt, NULL::integer, NULL::integer, NULL::integer FROM d WHERE d.meal
         UNION ALL
         SELECT DISTINCT 7, 'Children enrolled', CASE d.cat WHEN 'F' THEN 1 WHEN 'R' THEN 2 ELSE 3 END,
                CASE d.cat WHEN 'F' THEN 'Free' WHEN 'R' THEN 'Reduced' ELSE 'Base' END, NULL::date, d."ChildID", d."ProviderID", d."FamilyID" FROM d
@@ -1143,9 +1146,9 @@ LANGUAGE sql STABLE AS $$
         FROM d CROSS JOIN (VALUES (1, 'Breakfast'), (2, 'Lunch'), (3, 'Snack'), (4, 'Supper')) m(i, n)
         WHERE CASE m.i WHEN 1 THEN d."Breakfast" WHEN 2 THEN d."Lunch" WHEN 3 THEN d."Snack" ELSE d."Dinner" END),
     det AS (
-        SELECT l.*, count(*) FILTER (WHERE sec = 6) OVER () c6, count(*) FILTER (WHERE sec = 7) OVER () c7, 0::bigint c8,
+        SELECT l.*, count(*) FILTER (WHERE sec = 6) OVER () c6, count(*) FILTER (WHERE sec = 7) OVER () c7, count(*) FILTER (WHERE sec = 8) OVER () c8,
                count(*) FILTER (WHERE sec = 10) OVER () c10, count(*) FILTER (WHERE sec = 7 AND sub = 1) OVER () "Section7SubSection1Count", count(*) FILTER (WHERE sec = 7 AND sub = 2) OVER () "Section7SubSection2Count", count(*) FILTER (WHERE sec = 7 AND sub = 3) OVER () "Section7SubSection3Count", count(*) FILTER (WHERE sec = 10 AND sub = 1) OVER () "Section10SubSection1Count", count(*) FILTER (WHERE sec = 10 AND sub = 2) OVER () "Section10SubSection2Count", count(*) FILTER (WHERE sec = 10 AND sub = 3) OVER () "Section10SubSection3Count", count(*) FILTER (WHERE sec = 10 AND sub = 4) OVER () "Section10SubSection4Count", count(*) FILTER (WHERE sec = 10 AND sub = 5) OVER () "Section10SubSection5Count", count(*) FILTER (WHERE sec = 10 AND sub = 6) OVER () "Section10SubSection6Count", count(*) FILTER (WHERE sec = 10 AND sub = 7) OVER () "Section10SubSection7Count", count(*) FILTER (WHERE sec = 10 AND sub = 8) OVER () "Section10SubSection8Count", count(*) FILTER (WHERE sec = 10 AND sub = 9) OVER () "Section10SubSection9Count", count(*) FILTER (WHERE sec = 10 AND sub = 10) OVER () "Section10SubSection10Count", count(*) FILTER (WHERE sec = 10 AND sub = 11) OVER () "Section10SubSection11Count", count(*) FILTER (WHERE sec = 10 AND sub = 12) OVER () "Section10SubSection12Count",
-               dense_rank() OVER (ORDER BY sec) sc, row_number() OVER (PARTITION BY sec, sub ORDER BY l.dt, l."ChildID") ssc
+               dense_rank() OVER (ORDER BY sec) sc, count(*) OVER (PARTITION BY sec, sub) ssc
         FROM lines l WHERE "criDetailReport" = 1)
     SELECT s.*, 'Section ' || det.sec || '. ' || det.secn, coalesce(det.sec, 0), det.sc, det.sub, det.subn, det.ssc, det.dt::timestamp, 1,
            c."ChildID", c."LastName" || ', ' || c."FirstName", p."ProviderID", p."ProviderName", f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName",
