@@ -445,6 +445,8 @@ Public Class AttendanceFeeScreenTests
         Finally
             Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "0")
         End Try
+        ' The family that ListByDateRange takes as an Integer is refused empty on the page.
+        Assert.Contains("<input name=""FamilyID"" data-required=""data-required"" />", Site.GetPage("/FamilyFee/FamilyFeeProjectionResult"))
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
         ' A line opens and saves by the key that the inherited Edit(id) and Update(id) take.

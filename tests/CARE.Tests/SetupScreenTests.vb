@@ -292,7 +292,13 @@ Public Class SetupScreenTests
         Dim tag = TestData.UniqueText()
         Dim book = Regex.Match(Site.Post("/Setup/RateBook/Create?parentId=0", "ProviderID", "", "Name", "Book " & tag), "/Setup/RateBook/Edit/(\d+)\?").Groups(1).Value
         Dim description = Regex.Match(Site.Post("/Setup/RateBookDetailDescription/Create?parentId=0", "Name", "Care " & tag, "FullFee", "false"), "/Setup/RateBookDetailDescription/Edit/(\d+)\?").Groups(1).Value
-        Dim detail = SendForm(Site.GetPage("/Setup/RateBook"), "RateBook/NewDetail", True, "RateBookID", book, "RateBookDetailID", "0", "RateBookDetailDisplay", "1", "DescriptionID", description)
+        ' The description that the details list takes and the book and mode that RateBookModification reads are refused
+        ' empty on the page; the book opens for its modification with them.
+        Dim index = Site.GetPage("/Setup/RateBook")
+        Assert.Contains("<select name=""DescriptionID"" data-required=""data-required""", index)
+        Assert.Contains("<input name=""RateBookID"" data-required=""data-required"" /></label> <label>Mode (Add or Edit) <input name=""Mode"" data-required=""data-required"" />", index)
+        Assert.Contains("value=""Book " & tag & """", Site.GetPage("/Setup/RateBook/RateBookModification?RateBookID=" & book & "&Mode=Edit"))
+        Dim detail = SendForm(index, "RateBook/NewDetail", True, "RateBookID", book, "RateBookDetailID", "0", "RateBookDetailDisplay", "1", "DescriptionID", description)
         Dim sheet = SendForm(detail, "RateBook/NewRateSheet", True)
         Assert.Contains("A valid effective date is required.", WebUtility.HtmlDecode(Regex.Match(sheet, "data-rules=""([^""]*)""").Groups(1).Value))
         Dim saved = SendForm(sheet, "RateBook/CreateDetailRate", True, "Mode", "Add", "NewEffectiveDate", "01/01/2036", "CopyingRates", "false")

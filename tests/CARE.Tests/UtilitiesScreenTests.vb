@@ -305,6 +305,8 @@ Public Class UtilitiesScreenTests
         ' Property IDs 1, 4, 5 and 7 take another of the posted values: this one is above them.
         Dim propertyID = CInt(Sql("INSERT INTO ""tlkpProperty"" (""PropertyID"", ""PropertyType"", ""PropertyName"", ""PropertyAlias"") " &
                                   "SELECT greatest(max(""PropertyID""), 10) + 1, 1, @p0, @p0 FROM ""tlkpProperty"" RETURNING ""PropertyID""", "Label" & controlName))
+        ' The control that List takes as an Integer is refused empty on the page.
+        Assert.Contains("<select id=""objectControlID"" name=""objectControlID"" data-required=""data-required"">", Site.GetPage("/Utilities/CustomProperties"))
         Assert.Contains(controlName, Site.GetPage("/Utilities/CustomProperties/GetObjectControlsForObject?ObjectControlID=" & Sql("SELECT ""ObjectID"" FROM ""tlkpObjectControl"" WHERE ""ObjectControlID"" = @p0", controlID).ToString()))
         Site.Post("/Utilities/CustomProperties/Create?ObjectControlID=" & controlID, "PropertyID", propertyID.ToString(), "PropertyValue", "Shown label", "PropertyValue", "True")
         Dim list = Site.GetPage("/Utilities/CustomProperties/ListContent?objectControlID=" & controlID)
@@ -359,6 +361,8 @@ Public Class UtilitiesScreenTests
         ' The page's transfer form is called from the page (the action answers a Boolean).
         Dim page = Site.GetPage("/Utilities/SpecialistTransfer")
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/Transfer"" id=""TransferForm"">", page)
+        ' Both specialists, which Transfer reads by .Value, are refused empty.
+        Assert.Equal(2, Regex.Matches(page, "<select id=""(From|To)Specialist"" name=""\1Specialist"" data-required=""data-required"">").Count)
         ' The worklist is set for a specialist's families and cleared in place.
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/SetFamilyList"">", page)
         Assert.Contains("<form data-call method=""post"" action=""/Utilities/SpecialistTransfer/ClearFamilyList"">", page)

@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Projected Fees</h2>
     <form method="get" action="<%= Url.Action("ListByDateRange") %>">
-        <label>Family ID <input name="FamilyID" /></label>
+        <label>Family ID <input name="FamilyID" data-required="data-required" /></label>
         <label>Start <input name="StartDate" value="<%= CDate(ViewData("StartDate")).ToString("MM/dd/yyyy") %>" /></label>
         <label>Stop <input name="StopDate" value="<%= CDate(ViewData("StopDate")).ToString("MM/dd/yyyy") %>" /></label>
         <input type="submit" value="Show" />

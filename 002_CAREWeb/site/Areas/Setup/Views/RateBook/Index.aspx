@@ -12,14 +12,18 @@
     <form data-call method="get" action="<%= Url.Action("RateBookDetailList") %>">
         <label>Rate book ID <input name="ID" /></label>
         <label>Display <input name="RateBookDetailDisplay" value="1" data-required="data-required" /></label>
-        <label>Description <select name="DescriptionID" data-fill="<%= Url.Action("RequeryDescription") %>" data-get data-key="desc" data-on="ID RateBookDetailDisplay"
+        <label>Description <select name="DescriptionID" data-required="data-required" data-fill="<%= Url.Action("RequeryDescription") %>" data-get data-key="desc" data-on="ID RateBookDetailDisplay"
             data-with='{"RateBookID":"ID","RateDisplay":"RateBookDetailDisplay"}'></select></label>
         <label>Effective date <input name="EffectiveDate" /></label> <span data-fill="<%= Url.Action("RequeryEffectiveDate") %>" data-get data-key="effectiveDates" data-on="DescriptionID"
             data-with='{"RateBookDescriptionID":"DescriptionID","RateBookID":"ID","RatebookDetailDisplay":"RateBookDetailDisplay"}'></span>
         <input type="submit" value="Details" />
     </form>
+    <form data-call method="get" action="<%= Url.Action("RateBookModification") %>">
+        <label>Rate book ID <input name="RateBookID" data-required="data-required" /></label> <label>Mode (Add or Edit) <input name="Mode" data-required="data-required" /></label>
+        <input type="submit" value="RateBookModification" />
+    </form>
     <% ViewData("FormMethod") = "get" : ViewData("FormCall") = True
-       For Each a In {"NewDetail", "RateBookModification", "RateBookFromProvider", "RateBookSearchCriteria", "RateBookReportCriteria"}
+       For Each a In {"NewDetail", "RateBookFromProvider", "RateBookSearchCriteria", "RateBookReportCriteria"}
            ViewData("FormAction") = a : Html.RenderPartial("_ActionForm")
        Next
        ViewData("FormMethod") = "post" : ViewData("FormCall") = Nothing

@@ -9,7 +9,7 @@
             <option value="<%= o.ID %>"><%= Html.Encode(o.Alias) %></option>
         <% Next %>
         </select>
-        <label for="objectControlID">Control</label> <select id="objectControlID" name="objectControlID"></select>
+        <label for="objectControlID">Control</label> <select id="objectControlID" name="objectControlID" data-required="data-required"></select>
         <input type="submit" value="Show properties" />
     </form>
     <script type="text/javascript">

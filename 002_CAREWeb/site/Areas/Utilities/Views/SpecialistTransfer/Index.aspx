@@ -2,7 +2,7 @@
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Specialist transfer</h2>
     <form data-call method="post" action="<%= Url.Action("Transfer") %>" id="TransferForm">
-        <p><label for="FromSpecialist">From specialist</label> <select id="FromSpecialist" name="FromSpecialist"></select>
+        <p><label for="FromSpecialist">From specialist</label> <select id="FromSpecialist" name="FromSpecialist" data-required="data-required"></select>
            <label for="TypeID">Families</label> <select id="TypeID" name="TypeID"><option value="1">Primary specialist</option><option value="2">Any specialist</option></select>
            <label for="TermOption">Terminated</label> <select id="TermOption" name="TermOption"><option value="0">All families</option><option value="1">Leave out those terminated before</option><option value="2">Only those terminated before</option></select>
            <label for="FamilyTermDate">Term date</label> <input type="text" id="FamilyTermDate" name="TermDate" />
@@ -16,7 +16,7 @@
            <select id="Assigned" multiple="multiple" size="8">
            <% For Each f As CAREData.SpecialistFamilies In ViewData("AssignedFamilies") %><option value="<%= f.ID %>"><%= Html.Encode(f.Name) %></option><% Next %>
            </select></p>
-        <p><label for="ToSpecialist">To specialist</label> <select id="ToSpecialist" name="ToSpecialist"></select>
+        <p><label for="ToSpecialist">To specialist</label> <select id="ToSpecialist" name="ToSpecialist" data-required="data-required"></select>
            <input type="submit" value="Transfer" /></p>
     </form>
     <%-- The worklist of families that Transfer reads: set for a specialist's families (SetFamilyList) or cleared. --%>
