@@ -179,6 +179,10 @@ Public Class SetupScreenTests
         Assert.DoesNotContain(name, Site.GetPage("/Setup/SchoolDistrict"))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpSchoolDistrict"" WHERE ""SchoolDistrictID"" = @p0) + " &
             "(SELECT count(*) FROM ""tlkpSchoolDistrictVacation"" WHERE ""SchoolDistrictID"" = @p0)", CInt(id))))
+        ' J322: a district added from the list's Add gets its key as the screen's Add gives it (it was stored under 0).
+        Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/Setup/SchoolDistrict/List"), "<a href=""([^""]*/Add[^""]*)"">Add</a>").Groups(1).Value))
+        Dim listed = Regex.Match(Site.Post(FormAction(add), "Name", name), "/Setup/SchoolDistrict/Edit/(\d+)\?").Groups(1).Value
+        Assert.True(CInt(listed) > CInt(id), listed)
     End Sub
 
     <Fact>

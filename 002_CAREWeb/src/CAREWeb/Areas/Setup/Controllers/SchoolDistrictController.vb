@@ -52,6 +52,8 @@ Namespace CAREWeb.Areas.Setup.Controllers
       PropertyList.Add("Name")
 
       If TryUpdateModel(objectToBind, PropertyList.ToArray, form.ToValueProvider) Then
+        ' A new district (ID 0) gets its key as SaveSchoolDistrict gives it.
+        If objectToBind.ID = 0 Then objectToBind.ID = GetNextID("SchoolDistrictID")
         Return objectToBind
       End If
 
