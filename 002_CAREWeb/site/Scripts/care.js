@@ -4,7 +4,8 @@
 //    data-required that is empty.
 // 2. A form marked data-call posts to an action that answers no page (a Sub, Content, Json or Nothing), as does a
 //    submit button so marked to its formaction: it is called from here, its outcome (the action's message or text,
-//    else that it is done) shows above the form, and the page's content is read again, so what it lists is up to date.
+//    the records it found, each with what the page's list offers for it, else that it is done) shows above the form,
+//    and the page's content is read again, so what it lists is up to date.
 //    Fields (not a form or list of their own) that a form's button brings go into that form.
 // 3. Checks: a form, or its submit button, names in data-checks the actions its save depends on, a list of
 //    {"url": address, "get": true when the action takes GET, "with": {parameter: field, or "=value"}, "flag": the key
@@ -107,6 +108,9 @@ var care = (function () {
             m = o.message || o.Message || o.msg || o.strMsg || o.parseErrorMsg || o.error || (typeof o.result === "string" ? o.result : "");
             if (o.success === false || o.result === false || o.isValid === false) return m || "Not done.";
             if (m || o.success === true || o.result === true) return m || "Done.";
+            // A list of records (a search's results): each record's values, a line each.
+            var found = records(o);
+            if (found) return found.length ? found.map(function (x) { return outcome(status, type, JSON.stringify(x)); }).join("\n") : "No records.";
             // An answer of values only: its simple values, named (an empty one, such as no error, says nothing; those of a
             // set of named values, such as id: name, too).
             var simple = function (v) { return v === null || typeof v !== "object"; };
@@ -116,6 +120,12 @@ var care = (function () {
         // A list's choices only (the options that the inactive date's update gives back) are no message: the action is done.
         if (/^\s*(<option\b[^>]*>[^<]*<\/option>\s*)+$/i.test(text)) return "Done.";
         return text.replace(/^\s+|\s+$/g, "") || "Done.";
+    }
+
+    // The records an answer lists (its one value, a list of records with ids), else null.
+    function records(o) {
+        var k = o && typeof o === "object" ? Object.keys(o) : [];
+        return k.length === 1 && Array.isArray(o[k[0]]) && o[k[0]].every(function (x) { return x && typeof x === "object" && ("id" in x || "ID" in x); }) ? o[k[0]] : null;
     }
 
     function trim(s) { return String(s).replace(/^\s+|\s+$/g, ""); }
@@ -150,6 +160,13 @@ var care = (function () {
         form.parentNode.insertBefore(list, form);
     }
 
+    // What the page's list offers for a record: the links and buttons of its row (those whose addresses end in its id).
+    function actions(record) {
+        var id = String("id" in record ? record.id : record.ID), own = function (e) { return new URL(e.getAttribute("href") || e.getAttribute("action"), location.href).pathname.split("/").pop() === id; };
+        var row = [].filter.call(document.querySelectorAll("#main table tr"), function (tr) { return [].some.call(tr.querySelectorAll("a[href], form[action]"), own); })[0];
+        return row ? " " + [].map.call(row.querySelectorAll("a[href], form[action]"), function (e) { return e.outerHTML; }).join(" ") : "";
+    }
+
     // Calls a form's action from the page; the outcome shows above the form (above the list it is in), and the lists
     // of the page (its tables) are read again; where the page's content has changed shape, all of it.
     function call(form, submitter) {
@@ -167,6 +184,8 @@ var care = (function () {
                 document.open(); document.write(text); document.close(); return;
             }
             var fragment = ok && /^\s*<(?!option\b)/i.test(text), message = fragment ? text : outcome(r.status, r.getResponseHeader("Content-Type") || "", text);
+            var found = null;
+            try { found = ok && !fragment && records(JSON.parse(text)); } catch (e) { }
             // Fields (not a form or list of their own) that a form's button brings are the form's: they go in before its buttons,
             // in place of its fields of the same names (a count of its lines).
             var part = document.createElement("div");
@@ -199,6 +218,8 @@ var care = (function () {
                     if (!main.contains(holder)) holder = main.firstElementChild || main;
                     applyProperties();
                 }
+                // A list of records found shows each with what the page's list offers for it.
+                if (found && found.length) return show(holder, message.split("\n").map(function (line, i) { var e = document.createElement("span"); e.textContent = line; return e.innerHTML + actions(found[i]); }), "notice", true);
                 show(holder, [message], ok ? "notice" : "errors", fragment);
             };
             page.send();
