@@ -216,6 +216,10 @@ Public Class ReportsCTests
         ' Only the billed families: ours has no fee in January.
         Assert.DoesNotContain("Pat Fam" & T, Report("/Reports/FamilyFeeListingReport/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026",
                               "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "1", "FamilyStatusID", "0"))
+        ' A second family listed: the footer counts the families, not one family's lines.
+        Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsCData.sql")).Replace("__T__", "D" & T.Substring(1)))
+        Dim families = Sql("SELECT count(DISTINCT ""FamilyID"") FROM ""srptFamilyFeeListing""(1, 0, 0, 0, 0, 0, '2026-01-01', '2026-01-31')")
+        Assert.Contains(" " & families & " Total Families:", ReportsATests.Texts(Report("/Reports/FamilyFeeListingReport/DisplayReport", criteria)))
         Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/FamilyFeeListingReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
         Using book As New ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, SiteFixture.Form(criteria))))
             Dim cells = book.Workbook.Worksheets.First().Cells.Select(Function(c) c.Text).ToList()

@@ -429,7 +429,7 @@ $$;
 -- the full- and part-time fees of the fee schedule (tsysFamilyFee) in force then for them, and each of the family's
 -- children's schedule lines in force on that date (program, hours, days, provider, classroom). BilledStatus true keeps
 -- the families billed a fee in the range; FamilyStatusID true those not terminated; ExcludeLOA leaves children on
--- leave out; waived fees are left out unless IncludeWaivedFee.
+-- leave out; waived fees are left out unless IncludeWaivedFee. FamilyCount is the number of families listed.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeListing"("criDivisionID" integer DEFAULT 0, "criSpecialistID" integer DEFAULT 0,
     "criProgramID" integer DEFAULT 0, "criProgramGroupID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criClassroomID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -460,7 +460,7 @@ LANGUAGE sql STABLE AS $$
           AND (NOT coalesce("criFamilyStatusID", false) OR f."TermDate" IS NULL OR f."TermDate" > h."EffectiveDate"))
     SELECT i."FamilyID", i."ParentName", i.spec, i."EffectiveDate", i."FamilyFeeEffectiveDate", i."IncomeTotal", i."Size"::int,
            i."FamilyFeeType"::int, ff."FTFee", ff."PTFee", CASE WHEN i.billed THEN 'Billed' ELSE 'Not billed' END,
-           count(*) OVER (PARTITION BY i."FamilyID"), c."ChildID", c."LastName" || ', ' || c."FirstName", s."ScheduleID", s."StartDate", s."StopDate",
+           dense_rank() OVER (ORDER BY i."FamilyID") + dense_rank() OVER (ORDER BY i."FamilyID" DESC) - 1, c."ChildID", c."LastName" || ', ' || c."FirstName", s."ScheduleID", s."StartDate", s."StopDate",
            pr."ProviderName", cl."ClassName", NULL::text, p."ProgramCode", pt."PaymentType", sd."StartTime", sd."StopTime", sd."WeeklyHours", sd."Variable",
            d.d[1], d.d[2], d.d[3], d.d[4], d.d[5], d.d[6], d.d[7],
            (SELECT x."Division" FROM "tlkpDivision" x WHERE x."DivisionID" = "criDivisionID"),
