@@ -166,7 +166,11 @@ Public Class AttendanceFeeScreenTests
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim index = Site.GetPage("/AttendanceTracking/AttendanceHistory?AttendanceView=1")
-        Assert.Contains("name=""CriteriaStartDate""", PageCalls.CallForm(Site, index, "DeleteDateCriteria"))
+        Dim dates = PageCalls.CallForm(Site, index, "DeleteDateCriteria")
+        Assert.Contains("name=""CriteriaStartDate""", dates)
+        ' With no accounting closing date (the seed's option is empty) both show it empty, not as the least date.
+        Assert.Contains("Accounting closing date: </p>", index)
+        Assert.Contains("Accounting closing date: </p>", dates)
         Dim show = Regex.Match(index, "<form data-call id=""criteria"" method=""get"" action=""([^""]*)""").Groups(1).Value
         Dim history = WebUtility.HtmlDecode(Site.GetPage(show & $"?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025"))
         Dim check = Regex.Match(history, "action=""[^""]*/Delete"" data-checks='\[\{""url"":""([^""]*)"",""flag"":""result"",""with"":\{""AttendanceDate"":""=([^""]*)""")
@@ -387,6 +391,7 @@ Public Class AttendanceFeeScreenTests
         d.PostMarchFees()
         d.SetIncome(5000)
         Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
+        Assert.Contains("Accounting closing date: </p>", Site.GetPage("/FamilyFee/FamilyFeeAdjustment"))
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Calculate"), criteria))
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Clear"), criteria))
