@@ -369,13 +369,14 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""action"":""PrintStatement""", Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeHistory"), "action=""([^""]*/PrintAction)""").Groups(1).Value))
     End Sub
 
-    ''' <summary>J083: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement.</summary>
+    ''' <summary>J083, J156: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
+    ''' of that month (the standard format reads the month from Month and Year).</summary>
     <Fact>
-    Public Sub J083_TheStatementIsPrintedFromItsPage()
+    Public Sub J083_J156_TheStatementIsPrintedFromItsPageForItsMonth()
         Dim d As New AttendanceFeeData
         d.PostMarchFees()
         Dim statement = PageCalls.CallForm(Site, Site.GetPage("/FamilyFee/FamilyFeeHistory"), "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
-        Assert.Contains("name=""StartDate"" value=""04/01/2025""", statement)
+        Assert.Contains("name=""Month"" value=""4""", statement)
         Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Dim form = Regex.Match(statement, "<form method=""post"" action=""([^""]*FamilyFeeStatementReport[^""]*)"">.*?</form>", RegexOptions.Singleline)
         Dim fields = FormFields(form.Value).ToList()
@@ -383,6 +384,7 @@ Public Class AttendanceFeeScreenTests
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, WebUtility.HtmlDecode(form.Groups(1).Value), SiteFixture.Form(fields.ToArray())))
         Assert.StartsWith("%PDF", pdf)
         Assert.Contains(name, pdf)
+        Assert.Contains("(From 4/1/2025 To 4/30/2025)", pdf)
     End Sub
 
     <Fact>

@@ -16,9 +16,18 @@
         <label>Zip <input name="remittanceZip" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceZip")) %>" /></label>
         <input type="submit" value="Save texts" />
     </form>
+    <%-- The print sends what the chosen format reads (FamilyFeeStatementReportController): the standard format, ZENLELIX, IxroTo,
+         GARLAVIO (with its own limit of the fee lines) and any other number take the division and the month from DivisionID, Month
+         and Year; the other formats from DivisionID_SubForm, StartDate and StopDate. --%>
+    <% Dim n As Integer : Integer.TryParse(ViewData("Format") & "", n)
+       Dim f As FamilyFeeStatementReportFormat = n
+       Dim byMonth = Not [Enum].IsDefined(GetType(FamilyFeeStatementReportFormat), f) OrElse {FamilyFeeStatementReportFormat.Standard, FamilyFeeStatementReportFormat.ZENLELIX,
+           FamilyFeeStatementReportFormat.IxroTo, FamilyFeeStatementReportFormat.GARLAVIO}.Contains(f) %>
     <form method="post" action="<%= Url.Action("DisplayReport", "FamilyFeeStatementReport", New With {.Area = "Reports"}) %>">
-        <label>Division ID <input name="DivisionID" value="<%= ViewData("DivisionID_SubForm") %>" /></label> <label>Family ID <input name="FamilyID" /></label>
-        <label>Start <input name="StartDate" value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate" value="<%= d("StopDate_subForm") %>" /></label>
+        <label>Division ID <input name="<%= If(byMonth, "DivisionID", "DivisionID_SubForm") %>" value="<%= ViewData("DivisionID_SubForm") %>" /></label> <label>Family ID <input name="FamilyID" /></label>
+        <% If byMonth Then %><label>Month <input name="Month" value="<%= CDate(ViewData("StartDate")).Month %>" /></label> <label>Year <input name="Year" value="<%= CDate(ViewData("StartDate")).Year %>" /></label><% End If %>
+        <% If f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label><input type="checkbox" name="LimitFamFeeTransactions_subForm" value="true" /> Limit the fee lines to</label><% End If %>
+        <% If Not byMonth OrElse f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label>Start <input name="StartDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StopDate_subForm") %>" /></label><% End If %>
         <input type="hidden" name="ExportFormat" value="PDF" />
         <input type="submit" value="Print statement" />
     </form>
