@@ -166,7 +166,11 @@ Public Class AttendanceFeeScreenTests
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim index = Site.GetPage("/AttendanceTracking/AttendanceHistory?AttendanceView=1")
-        Assert.Contains("name=""CriteriaStartDate""", PageCalls.CallForm(Site, index, "DeleteDateCriteria"))
+        Dim dates = PageCalls.CallForm(Site, index, "DeleteDateCriteria")
+        Assert.Contains("name=""CriteriaStartDate""", dates)
+        ' With no accounting closing date (the seed's option is empty) both show it empty, not as the least date.
+        Assert.Contains("Accounting closing date: </p>", index)
+        Assert.Contains("Accounting closing date: </p>", dates)
         Dim show = Regex.Match(index, "<form data-call id=""criteria"" method=""get"" action=""([^""]*)""").Groups(1).Value
         Dim history = WebUtility.HtmlDecode(Site.GetPage(show & $"?ChildID={d.ChildID}&ProviderID={d.ProviderID}&StartDate=03/01/2025&StopDate=03/31/2025"))
         Dim check = Regex.Match(history, "action=""[^""]*/Delete"" data-checks='\[\{""url"":""([^""]*)"",""flag"":""result"",""with"":\{""AttendanceDate"":""=([^""]*)""")
@@ -365,13 +369,14 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""action"":""PrintStatement""", Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeHistory"), "action=""([^""]*/PrintAction)""").Groups(1).Value))
     End Sub
 
-    ''' <summary>J083: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement.</summary>
+    ''' <summary>J083, J156: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
+    ''' of that month (the standard format reads the month from Month and Year).</summary>
     <Fact>
-    Public Sub J083_TheStatementIsPrintedFromItsPage()
+    Public Sub J083_J156_TheStatementIsPrintedFromItsPageForItsMonth()
         Dim d As New AttendanceFeeData
         d.PostMarchFees()
         Dim statement = PageCalls.CallForm(Site, Site.GetPage("/FamilyFee/FamilyFeeHistory"), "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
-        Assert.Contains("name=""StartDate"" value=""04/01/2025""", statement)
+        Assert.Contains("name=""Month"" value=""4""", statement)
         Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Dim form = Regex.Match(statement, "<form method=""post"" action=""([^""]*FamilyFeeStatementReport[^""]*)"">.*?</form>", RegexOptions.Singleline)
         Dim fields = FormFields(form.Value).ToList()
@@ -379,6 +384,7 @@ Public Class AttendanceFeeScreenTests
         Dim pdf = Text.Encoding.GetEncoding("iso-8859-1").GetString(Site.FetchBytes(Site.Cookies, WebUtility.HtmlDecode(form.Groups(1).Value), SiteFixture.Form(fields.ToArray())))
         Assert.StartsWith("%PDF", pdf)
         Assert.Contains(name, pdf)
+        Assert.Contains("(From 4/1/2025 To 4/30/2025)", pdf)
     End Sub
 
     <Fact>
@@ -387,6 +393,7 @@ Public Class AttendanceFeeScreenTests
         d.PostMarchFees()
         d.SetIncome(5000)
         Dim criteria As String() = {"divisionID", "1", "familyID", d.FamilyID, "startDate", "03/01/2025", "stopDate", "03/31/2025", "variable", "0", "transactionDate", "05/01/2025"}
+        Assert.Contains("Accounting closing date: </p>", Site.GetPage("/FamilyFee/FamilyFeeAdjustment"))
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Calculate"), criteria))
         Assert.Equal("105.00", Value(Site.GetPage("/FamilyFee/FamilyFeeAdjustment/List?" & SiteFixture.Form(criteria)), "grandtotal"))
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeAdjustment", "Clear"), criteria))
