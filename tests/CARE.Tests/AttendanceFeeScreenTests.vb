@@ -206,10 +206,16 @@ Public Class AttendanceFeeScreenTests
         Dim d As New AttendanceFeeData
         Dim sheet = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tblTimeSheet"" (""ChildID"",""ProviderID"",""StartDate"",""StopDate"",""DateCreated"",""UserID"") VALUES (@p0,@p1,'2025-03-01','2025-03-31',now(),1) RETURNING ""TimeSheetID""", d.ChildID, d.ProviderID))
         Dim status = AttendanceFeeData.Scalar("INSERT INTO ""tlkpTimeSheetStatus"" (""TimeSheetStatus"",""TimeSheetStatusCode"",""TimeSheetStatusInactive"") VALUES ('Received','R',false) RETURNING ""TimeSheetStatusID""").ToString()
+        ' Next control number fills its field (data-fill); the search's results show in place (data-call).
+        Dim index = Site.GetPage("/AttendanceTracking/AttendanceSheetStatusEntry")
+        Assert.Contains("data-on=""NextControlNumber"" data-key=""controlNumber""", index)
+        Assert.Matches("^\{""controlNumber"":\d+\}$", PageCalls.CallFill(Site, index, "UpdateControlNumber"))
         Dim page = Site.Post("/AttendanceTracking/AttendanceSheetStatusEntry/Create", "AttendanceSheetID", sheet, "AttendanceSheetStatusID", status, "StatusDate", "03/05/2025", "ControlNumber", "4711")
         Assert.Contains($"for sheet {sheet} on 3/5/2025", page)
         Assert.Equal(4711, CInt(AttendanceFeeData.Scalar("SELECT ""ControlNumber"" FROM ""tblTimeSheet"" WHERE ""TimeSheetID"" = @p0", sheet)))
-        Assert.Contains($"<td>{sheet}</td>", Site.GetPage($"/AttendanceTracking/AttendanceSheetStatusEntry/Search?ChildID={d.ChildID}&Month=3&Year=2025"))
+        Dim search = Site.GetPage("/AttendanceTracking/AttendanceSheetStatusEntry/ShowSearch")
+        Assert.Contains("<form data-call method=""get""", search)
+        Assert.Contains($"<td>{sheet}</td>", PageCalls.CallForm(Site, search, "/Search", "ChildID", d.ChildID.ToString(), "Month", "3", "Year", "2025"))
     End Sub
 
     <Fact>

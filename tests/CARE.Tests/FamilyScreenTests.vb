@@ -668,8 +668,11 @@ Public Class FamilyScreenTests
         Dim taskName = "Task " & TestData.UniqueText()
         Dim task = CInt(Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('" & taskName & "', true, false, false) RETURNING ""ComplianceTaskID"""))
         Dim path = "/CaseManagement/Family/" & id & "/Compliance/"
-        Assert.Contains("name=""AllowedFamilyCompliances"" value=""" & task & """", Site.GetPage(path & "Add"))
-        Site.Post(path & "Create", "DueDate", "05/01/2026", "SpecialistID", "", "AllowedFamilyCompliances", task.ToString(), task.ToString(), "pay stubs")
+        Dim add = Site.GetPage(path & "Add")
+        Assert.Contains("name=""AllowedFamilyCompliances"" value=""" & task & """", add)
+        ' Create answers with the list (a fragment), which the page shows in place.
+        Assert.Contains("<form data-call method=""post"" action=""" & path & "Create""", add)
+        Assert.Contains(taskName, PageCalls.CallForm(Site, add, path & "Create", "DueDate", "05/01/2026", "AllowedFamilyCompliances", task.ToString(), task.ToString(), "pay stubs"))
         Dim memo = "Review " & TestData.UniqueText()
         Site.Post(path & "CreateReminder", "ReviewDate", "06/01/2026", "ReviewMemo", memo, "CompletionDate", "", "SpecialistID", "")
         Dim tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)

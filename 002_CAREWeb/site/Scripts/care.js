@@ -15,9 +15,10 @@
 //    first whose answer flags a problem (true, a number above 0, a text, success/isValid/result false) shows its
 //    message, and the form does not post.
 // 4. Data helpers: an element marked data-fill (an action's address) is filled from that action's answer when a field
-//    of its form that data-on names (space-separated) changes: a list's (or datalist's) choices from the answer's items
-//    (or a dictionary's keys and values, or pairs of value and text; options it writes are put in as they are), or its
-//    choice from a value, a field's value or a block's content from the answer, or from its key data-key. data-get,
+//    of its form that data-on names (space-separated) changes, or a button (type button) so named is clicked: a list's
+//    (or datalist's) choices from the answer's items (or a dictionary's keys and values, or pairs of value and text;
+//    options it writes are put in as they are), or its choice from a value, a field's value or a block's content from
+//    the answer, or from its key data-key. data-get,
 //    data-with as for checks; data-when names the fields (space-separated) without whose value the fill is not asked.
 //    A field that a fill sets fills what depends on it in turn.
 // 5. A form that a fragment brought (opened in place) names its own rules in data-rules, checked with the page's.
@@ -333,12 +334,14 @@ var care = (function () {
         form.careChecked = false;
         if (form.hasAttribute("data-call") || (e.submitter && e.submitter.hasAttribute("data-call"))) { e.preventDefault(); call(form, e.submitter); }
     });
-    document.addEventListener("change", function (e) {
+    function refill(e) {
         var t = e.target, scope = t.form || document;
         [].forEach.call(scope.querySelectorAll("[data-fill][data-on]"), function (el) {
             if (el !== t && el.getAttribute("data-on").split(/\s+/).some(function (f) { return f && named(t, f); })) fill(el);
         });
-    });
+    }
+    document.addEventListener("change", refill);
+    document.addEventListener("click", function (e) { if (e.target.type === "button") refill(e); });
     document.addEventListener("DOMContentLoaded", applyProperties);
     return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
 })();

@@ -14,8 +14,9 @@
         <label>Attendance sheet ID <input name="AttendanceSheetID" /></label>
         <label>Status ID <input name="AttendanceSheetStatusID" /></label>
         <label>Status date <input name="StatusDate" value="<%= Date.Today.ToString("MM/dd/yyyy") %>" /></label>
-        <label>Control number <input name="ControlNumber" value="<%= If(ViewData("ControlNumber"), If(saved IsNot Nothing, saved.ControlNumber, Nothing)) %>" /></label>
-        <%= Html.ActionLink("Next control number", "UpdateControlNumber")%>
+        <%-- Next control number fills the field with the next one (UpdateControlNumber, data-fill). --%>
+        <label>Control number <input name="ControlNumber" value="<%= If(ViewData("ControlNumber"), If(saved IsNot Nothing, saved.ControlNumber, Nothing)) %>" data-fill="<%= Url.Action("UpdateControlNumber") %>" data-get data-on="NextControlNumber" data-key="controlNumber" /></label>
+        <input type="button" name="NextControlNumber" value="Next control number" />
         <input type="submit" value="Save" />
     </form>
 </asp:Content>
