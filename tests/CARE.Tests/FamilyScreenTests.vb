@@ -554,7 +554,8 @@ Public Class FamilyScreenTests
     Public Sub ReminderIsSavedWithItsComplianceEntryTickedAndClear()
         Dim id = AddFamily("Rem" & TestData.UniqueText())
         Dim add = Site.GetPage("/CaseManagement/Family/" & id & "/Reminders/Add")
-        Assert.Contains(".disabled = box.checked", add)
+        ' The box is found in the form being sent (a call in place may have brought it again).
+        Assert.Contains("var box = e.target.querySelector(""input[type=checkbox][name=ComplianceEntry]"")", add)
         For Each entry In {"true", "false"}
             Site.Post(FormAction(add, "/Reminders/Create"), "FamilyID", id.ToString(), "DueDate", "05/01/2026", "Description", "Entry", "ComplianceEntry", entry, "SelectTasks", "", "SubmitFromAdd", "True")
         Next
