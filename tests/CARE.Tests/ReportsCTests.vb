@@ -248,6 +248,9 @@ Public Class ReportsCTests
         ' The family is on cash aid: categorically free.
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
+        ' Year and Month empty, as the page comes: no month range.
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "", "Month", "", "AgencyOwnedCenter", "1",
+                         "SortBy", "1", "ReportFormat", "1"), "Kim Kid" & T)
         ' Off cash aid, 4321 for a household of 13 falls in the reduced band.
         Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam)
         Assert.Equal(1, Sql("SELECT ""Reduced"" FROM ""srptFoodProgramEligibility""(1, " & Prov & ", 0, '2026-03-01', '2026-03-31', 1, 1, 1)"))
@@ -351,6 +354,7 @@ Public Class ReportsCTests
     <Fact>
     Public Sub J160_FamilyNoticesOfAction()
         Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
+        Assert.Contains("name=""ID"" data-required=""data-required""", Site.GetPage("/Reports/FamilyNOAReport"))
         ' The approval in the staff layout (ZENROVEX 4): the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
         AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "4", Function() Report("/Reports/FamilyNOAReport/DisplayReport", "ID", noa.ToString())), "[X] Services Approved to Begin:", "Pat Fam" & T,
                   "Kim Kid" & T, "Program " & T, "8.0000", "12.3400", "NOA" & T)
@@ -368,6 +372,10 @@ Public Class ReportsCTests
     ''' <summary>Saves a FENVARIO report's header and accounting over HTTP (division 1, program group 0, the fiscal year of March 2026).</summary>
     Private Sub SaveHeaderAndAccounting(controller As String, ParamArray accounting As String())
         Site.Post("/Reports/" & controller & "/SaveHeader/1", "ProgramGroupID", "0", "AgencyName", "Agency " & T, "County", "County " & T)
+        ' The page's header form: its division refused empty, the header opened by it.
+        Dim page = Site.GetPage("/Reports/" & controller)
+        Assert.Contains("name=""id"" data-required=""data-required""", page)
+        Assert.Contains("Agency " & T, CallForm(Site, page, "ModifyHeader", "id", "1"))
         Assert.Contains("name=""FiscalYear"" value=""07/01/2025""", Site.Post("/Reports/" & controller & "/AccountingEntry", "DivisionID", "1",
                         "StartDate", "03/01/2026", "StopDate", "03/31/2026", "ProgramGroupID", "0"))
         Site.Post("/Reports/" & controller & "/SaveAccounting/1", {"FiscalYear", "07/01/2025", "ProgramGroupID", "0"}.Concat(accounting).ToArray())

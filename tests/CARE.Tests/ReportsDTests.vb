@@ -91,6 +91,9 @@ Public Class ReportsDTests
         ' Two days in February (8 and 5 hours): the month's days and hours.
         AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
                   "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
+        ' The Day view as the page sends it, Year and Month empty.
+        AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=&Month=&View=2&AttendanceDate=02/03/2026"),
+                  "Kid{T}, Kim|1|5.0000")
     End Sub
     <Fact>
     Public Sub J186_J189_SubmittedAttendancePrints()
@@ -326,6 +329,7 @@ Public Class ReportsDTests
     Public Sub J206_EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")
+        Assert.Contains("name=""Year"" data-required=""data-required""", Site.GetPage("/Reports/providerEnrollmentCountReport"))
     End Sub
 
     <Fact>

@@ -139,6 +139,10 @@ Public Class ReportsETests
                           "SubsidizedProviderReport", "SubsidizedProviderReport/ModifyHeader/1", "SMSUtilityReport/Criteria/1", "StatusNoteReport"}
             Assert.Contains("<input type=""submit""", Site.GetPage("/Reports/" & form))
         Next
+        ' The ID that the school district and request for documentation reports take is refused empty.
+        For Each form In {"SchoolDistrictReport", "ProviderRequestForDocumentationReport"}
+            Assert.Contains("name=""ID"" data-required=""data-required""", Site.GetPage("/Reports/" & form))
+        Next
     End Sub
 
     <Fact>

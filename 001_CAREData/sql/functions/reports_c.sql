@@ -613,7 +613,7 @@ LANGUAGE sql STABLE AS $$
         JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID"
         JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
         JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
-        WHERE s."StartDate" <= "criStopDate" AND coalesce(s."StopDate", 'infinity') >= "criStartDate"
+        WHERE s."StartDate" <= coalesce("criStopDate", 'infinity') AND coalesce(s."StopDate", 'infinity') >= coalesce("criStartDate", '-infinity')
           AND NOT coalesce(c."ExcludeFromFoodProgram", false) AND NOT coalesce(f."ExcludeFromFoodProgram", false)
           AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criProviderID", 0) = 0 OR s."ProviderID" = "criProviderID")
           AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID") AND ("criChildCareCenter" <> 1 OR pr."AgencyOwnedCenter")),
@@ -622,10 +622,10 @@ LANGUAGE sql STABLE AS $$
                CASE WHEN k."OnAid" OR k.foster THEN 'F' ELSE trim(st."FoodProgramEligibilityStatusCode") END code,
                CASE WHEN k."OnAid" OR k.foster THEN 'Free' ELSE coalesce(st."FoodProgramEligibilityStatus", '') END status
         FROM k
-        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = k."FamilyID" AND h."EffectiveDate" <= "criStopDate"
+        LEFT JOIN LATERAL (SELECT * FROM "tblFamilyIncomeFeeHistory" h WHERE h."FamilyID" = k."FamilyID" AND h."EffectiveDate" <= coalesce("criStopDate", 'infinity')
                            ORDER BY h."EffectiveDate" DESC LIMIT 1) h ON true
         LEFT JOIN LATERAL (SELECT x."FoodProgramEligibilityStatusID" FROM "tlkpFoodProgramEligibility" x
-                           WHERE x."FamilySize" = coalesce(h."FoodProgramSize", h."Size") AND x."EffectiveDate" <= "criStopDate"
+                           WHERE x."FamilySize" = coalesce(h."FoodProgramSize", h."Size") AND x."EffectiveDate" <= coalesce("criStopDate", 'infinity')
                              AND coalesce(h."FoodProgramIncomeTotal", h."IncomeTotal", 0) BETWEEN x."IncomeStart" AND coalesce(x."IncomeStop", 'infinity')
                              AND NOT coalesce(h."WaiveFoodProgramEligibility", false)
                            ORDER BY x."EffectiveDate" DESC LIMIT 1) b ON true

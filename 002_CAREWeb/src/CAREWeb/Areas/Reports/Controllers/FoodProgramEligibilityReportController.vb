@@ -70,7 +70,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim vStartDate As Date?
             Dim vStopDate As Date?
 
-            If (form("Month") Is Nothing Or form("Year") Is Nothing) Then
+            If (form("Month") Is Nothing Or form("Month") = "" Or form("Year") Is Nothing Or form("Year") = "") Then
                 vStartDate = Nothing
                 vStopDate = Nothing
             Else

@@ -53,7 +53,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' Month and Year are used only when neither StartDate nor StopDate was posted. If
             ' Month or Year is missing, both dates stay null and reach the procedure as DBNull.
             If form("StartDate") Is Nothing And form("StopDate") Is Nothing Then
-                If form("Month") Is Nothing Or form("Year") Is Nothing Then
+                If form("Month") Is Nothing Or form("Month") = "" Or form("Year") Is Nothing Or form("Year") = "" Then
                     sDate = Nothing
                     eDate = Nothing
                 Else
