@@ -220,7 +220,7 @@ var care = (function () {
                     applyProperties();
                 }
                 // A list of records found shows each with what the page's list offers for it.
-                if (found && found.length) return show(holder, message.split("\n").map(function (line, i) { var e = document.createElement("span"); e.textContent = line; return e.innerHTML + actions(found[i]); }), "notice", true);
+                if (found && found.length) return show(holder, found.map(function (x) { var e = document.createElement("span"); e.textContent = outcome(r.status, "application/json", JSON.stringify(x)); return e.innerHTML + actions(x); }), "notice", true);
                 show(holder, [message], ok ? "notice" : "errors", fragment);
             };
             page.send();
