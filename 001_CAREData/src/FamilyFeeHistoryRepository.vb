@@ -29,11 +29,7 @@ Public Class FamilyFeeHistoryRepository
     If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
       familyFeeHistory.PaymentTypeID = Entities.PaymentTypes.Where(Function(pt) pt.Code = "05").FirstOrDefault.ID
       ' A line added by hand is an invoice of its own, as the fee post makes its lines: the next InvoiceID, dated today.
-      If familyFeeHistory.InvoiceID = 0 Then
-        Dim nextID As New Global.System.Data.Entity.Core.Objects.ObjectParameter("ID", GetType(Integer))
-        Entities.spGetNextID("InvoiceID", nextID)
-        familyFeeHistory.InvoiceID = CInt(nextID.Value)
-      End If
+      If familyFeeHistory.InvoiceID = 0 Then familyFeeHistory.InvoiceID = NextID("InvoiceID")
       If familyFeeHistory.InvoiceDate = Date.MinValue Then familyFeeHistory.InvoiceDate = Today
 
       familyFeeHistory.UserID = UserID

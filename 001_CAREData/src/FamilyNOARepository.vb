@@ -68,11 +68,7 @@ Public Class FamilyNOARepository
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
             ' A notice generated from an income, program or schedule change comes without a key: it takes the
             ' next FamilyNOAID, as the notice form's does.
-            If familyNOA.ID = 0 Then
-                Dim nextID As New Global.System.Data.Entity.Core.Objects.ObjectParameter("ID", GetType(Integer))
-                Entities.spGetNextID("FamilyNOAID", nextID)
-                familyNOA.ID = CInt(nextID.Value)
-            End If
+            If familyNOA.ID = 0 Then familyNOA.ID = NextID("FamilyNOAID")
             Entities.FamilyNOAs.AddObject(familyNOA)
             ' These stamps are set after AddObject but before SaveChanges, so they go out in
             ' the same insert. The reflection check skips the stamp on an entity type that

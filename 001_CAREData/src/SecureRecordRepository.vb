@@ -17,4 +17,11 @@ Public MustInherit Class SecureRecordRepository(Of T)
         MyBase.New(EntityData, Username)
 
     End Sub
+
+    ''' <summary>The next key of a field (spGetNextID), for a record that comes without one.</summary>
+    Protected Function NextID(ByVal fieldName As String) As Integer
+        Dim id As New Global.System.Data.Entity.Core.Objects.ObjectParameter("ID", GetType(Integer))
+        Entities.spGetNextID(fieldName, id)
+        Return CInt(id.Value)
+    End Function
 End Class
