@@ -1378,7 +1378,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 27, l."BatchID", l."VoucherID", c."LastName", c."FirstName", l."StartDate"
 $$;
 
--- J241: the voucher grand totals, a line a batch.
+-- J241: the voucher grand totals, a line a batch: its providers' count and its sum taken once for each of them (the
+-- layout shows GrandTotals over ProviderCount as the batch's total).
 CREATE OR REPLACE FUNCTION "srptVoucher_GrandTotal"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1393,7 +1394,7 @@ CREATE OR REPLACE FUNCTION "srptVoucher_GrandTotal"("criDivisionID" integer DEFA
     "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL, "criSortBy" integer DEFAULT 0)
 RETURNS TABLE ("ProviderCount" bigint, "BatchID" integer, "GrandTotals" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT max(v."ProviderCount"), v."BatchID", sum(v."Total")
+    SELECT count(DISTINCT v."ProviderID"), v."BatchID", sum(v."Total") * count(DISTINCT v."ProviderID")
     FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
     GROUP BY v."BatchID" ORDER BY v."BatchID"
 $$;
@@ -1486,7 +1487,7 @@ LANGUAGE sql STABLE AS $$
     SELECT max(v."ProviderCount"), -sum(v."Total"), v."ProgramID", v."ProgramName", min(v."StartDate"), max(v."StopDate"), v."ProviderName",
            v."ProviderAPID", coalesce(pay."PayeeName", pay."ProviderName"), pay."ProviderAPID"
     FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
-    JOIN "tblProviderGarnishment" g ON g."ProviderGarnishmentID" = v."ProviderGarnishmentID"
+    JOIN "tblProviderGarnishment" g ON g."ProviderGarnishmentID" = v."ProviderGarnishmentID" AND g."ProviderID" = v."ProviderID"
     LEFT JOIN "tblProvider" pay ON pay."ProviderID" = g."PayTo"
     GROUP BY g."ProviderGarnishmentID", v."ProgramID", v."ProgramName", v."ProviderName", v."ProviderAPID", pay."PayeeName", pay."ProviderName", pay."ProviderAPID"
     ORDER BY v."ProviderName", v."ProgramName"
