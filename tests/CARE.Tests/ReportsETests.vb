@@ -271,6 +271,25 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub J241_ABatchOfTwoProvidersTotalsOnceAndListsOnlyTheGarnishmentWithheld()
+        ' A batch of 1,236.00 to this provider and a second, 123.60 withheld from this one and paid to the second, as the posting writes it.
+        Dim batch = Sql(Fill("DO $$ DECLARE b int := (SELECT ""ID"" FROM ""spGetNextID""('BatchID')); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g int; BEGIN
+            INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
+            INSERT INTO ""tblProviderGarnishment"" (""ProviderID"", ""GarnishmentType"", ""GarnishmentRate"", ""GarnishmentTotal"", ""StartDate"", ""StopDate"", ""PayTo"") VALUES ({Prov}, 2, 123.6, 123.6, '2026-01-01', '2026-12-31', pay) RETURNING ""ProviderGarnishmentID"" INTO g;
+            INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
+                ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
+            SELECT l.""LedgerDate"", b, v.n, CASE WHEN v.n < 3 THEN l.""FamilyID"" END, l.""ChildID"", l.""ProgramID"", v.prov, v.g, l.""StartDate"", l.""StopDate"", l.""PaymentTypeID"", l.""RateTypeID"", l.""CareTimeID"",
+                v.t, 1, v.t, false, 1, false, false, false, 0, false, false, false, false
+            FROM ""tblAPLedger"" l, (VALUES (1, {Prov}, NULL, 1000), (2, pay, NULL, 236), (1, {Prov}, g, -123.6), (3, pay, g, 123.6)) v(n, prov, g, t) WHERE l.""VoucherID"" = 7001 AND l.""ProviderID"" = {Prov};
+            END $$; SELECT max(""BatchID"") FROM ""tblAPLedger"" WHERE ""Total"" = 236"))
+        Dim form = "DivisionID=0&SortBy=p,1&ReportFormat=5&BatchIDFrom=" & batch.ToString() & "&BatchIDTo=" & batch.ToString()
+        AssertPdf(Report("/Reports/VoucherReport/DisplayReport", form), "2|1236.0000")
+        Dim garnishments = Report("/Reports/VoucherReport/PrintGarnishmentReport", form)
+        AssertPdf(garnishments, "Provider {T}/AP{T}|Second {T}/AP{T}|123.6000")
+        Assert.DoesNotContain("(-123.6000)", garnishments)
+    End Sub
+
+    <Fact>
     Public Sub J241_VoucherAndCheckLayoutsOfTheSystemOptions()
         Dim checks = "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"
         For Each layout In {"VoucherReportFormat|0|2|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kim Kid{T}|P{T}|617.2800",
