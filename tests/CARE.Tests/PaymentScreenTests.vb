@@ -48,6 +48,17 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
+    ''' <summary>J088: where recorded attendance stands, Pay from is filled with 3, which the page offers, and the payment is calculated from that attendance.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntryPaysFromRecordedAttendanceWhereItStands()
+        Dim c = PaymentCase.Create()
+        Dim entry = $"View=1&ChildID={c.Child}&ProviderID={c.Provider}&{October}"
+        Assert.Contains("""source"":3", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/DefaultPaymentSource", entry))
+        Assert.Contains("<option value=""3"">", Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"))
+        Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CalculatePayment", entry & "&PaymentSource=3"))
+        Assert.Contains("<td class=""units"">3.0000</td><td class=""total"">120.00</td>", Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026"))
+    End Sub
+
     ''' <summary>J088: the entry page's Clear form posts, empties the user's calculated lines and returns to the page's view.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryClearEmptiesTheCalculatedLines()

@@ -29,7 +29,7 @@
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID") %>
         Absences <span class="absences" data-fill="<%= Url.Action("PopulateAbsCount") %>" data-on="ChildID StartDate StopDate"></span>
-        <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option></select></label>
+        <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option><option value="3">Recorded attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
     <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>

@@ -130,7 +130,7 @@ Partial Public Class ProviderPaymentEntryController
             _PPRepository.TempToPermTransfer(childID, providerID, startDate, stopDate)
         End If
 
-        Dim temp As Boolean = If(PaymentSource = 2, True, False) '2 = TEMP, 3 = PERM, PaymentSource from ProviderPaymentConflict JAPT-832
+        Dim temp As Boolean = If(PaymentSource = 2 OrElse PaymentSource = 3, True, False) '2 = TEMP, 3 = PERM: both calculate from the attendance, PaymentSource from ProviderPaymentConflict JAPT-832
         Dim BR_157 = _PPRepository.Calculate(childID, providerID, startDate, stopDate, temp)
         warningMessage = ""
         validationErrors = ""
