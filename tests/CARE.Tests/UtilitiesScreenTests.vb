@@ -322,6 +322,17 @@ Public Class UtilitiesScreenTests
         Assert.Contains("Shown label", Site.GetPage(all))
     End Sub
 
+    ''' <summary>J343: the blank form chosen again, the control lookup answers no list (500): the page's script empties the control list.</summary>
+    <Fact>
+    Public Sub TheBlankFormEmptiesTheControlList()
+        Dim script = Regex.Match(Site.GetPage("/Utilities/CustomProperties"), "<script type=""text/javascript"">(.*?)</script>", RegexOptions.Singleline).Groups(1).Value
+        Dim engine As New Jint.Engine()
+        engine.Execute("var list = {innerHTML: 'x'}, form = {value: ''}, document = {getElementById: function (id) { return id === 'ObjectID' ? form : list; }};" &
+                       "function XMLHttpRequest() { var r = this; r.open = function () { }; r.send = function () { r.status = 500; r.responseText = '<html></html>'; r.onload(); }; }")
+        engine.Execute(script).Execute("form.onchange();")
+        Assert.Equal("", engine.Execute("list.innerHTML").GetCompletionValue().ToString())
+    End Sub
+
     ''' <summary>J343: each property's Add form names as its value (the rule's field) the input that Create reads for it: Visible's its True/false list, its text box left empty.</summary>
     <Fact>
     Public Sub EachPropertysAddFormChecksTheInputItsValueComesFrom()

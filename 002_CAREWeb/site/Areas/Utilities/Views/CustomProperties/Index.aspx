@@ -19,7 +19,7 @@
             req.open("GET", "<%= Url.Action("GetObjectControlsForObject") %>?ObjectControlID=" + this.value);
             req.onload = function () {
                 var list = document.getElementById("objectControlID"); list.innerHTML = "";
-                JSON.parse(req.responseText).forEach(function (c) { list.add(new Option(c.Alias, c.ID)); });
+                if (req.status < 400) JSON.parse(req.responseText).forEach(function (c) { list.add(new Option(c.Alias, c.ID)); });
             };
             req.send();
         };
