@@ -309,6 +309,16 @@ Public Class ReportsCTests
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
     <Fact>
+    Public Sub J164_AFamilyWithTwoChildrenPrintsOnceWithBoth()
+        Sql("INSERT INTO ""tblChild"" (""FamilyID"", ""ChildID"", ""FirstName"", ""LastName"", ""BirthDate"", ""FirstEnrolled"", ""ConcurrentCare"", ""LOA"", ""FosterChild"", " &
+            """GuardianChild"", ""Exclude9600"", ""CD9608OnFile"", ""EntryDate"", ""ExcludeFromFoodProgram"") SELECT " & Fam & ", max(""ChildID"") + 1, 'Lee', 'Kid" & T & "', " &
+            "'2023-03-01', '2026-01-01', false, false, false, false, false, false, now(), false FROM ""tblChild""")
+        Dim file = ReportsATests.Texts(Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", "1", "UseMainAddress", "1", "DivisionID", "1",
+                                              "FamilyID", Fam.ToString(), "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true"))
+        Assert.Single(System.Text.RegularExpressions.Regex.Matches(file, "Fam" & T & ", Pat"))
+        Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(file, " - Kid" & T).Count)
+    End Sub
+    <Fact>
     Public Sub J164_TheExportFormExportsTheFamily()
         Assert.Contains("Fam" & T, CallForm(Site, Site.GetPage("/Reports/FamilyReport"), "FamilyReport/ExportReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "FamilyTermShow", "2", "ChildTermShow", "2"))
     End Sub
@@ -478,6 +488,16 @@ Public Class ReportsCTests
                 "FamilyTerminationStatus", "1", "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
             Assert.True(file.StartsWith("%PDF") AndAlso file.ToUpper().Contains(("Fam" & T).ToUpper()), "layout " & layout)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub J156_Format7FooterShowsTheFamilysFigures()
+        ' A payment of 50 on March 15th, the family's last line: the footer shows February's 150, the 50 and March's 225.50.
+        Sql("INSERT INTO ""tblARLedger"" (""LedgerID"", ""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
+            "SELECT max(""LedgerID"") + 1, '2026-03-15', 1, min(""InvoiceID"") FILTER (WHERE ""FamilyID"" = " & Fam & "), '2026-03-15', " & Fam & ", -50, 2, 1, false FROM ""tblARLedger""")
+        Dim file = WithOption("FamilyFeeStatement", "7", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID_SubForm", "1",
+                              "FamilyID", Fam.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026"))
+        Assert.Contains("150.0000 Prior Charges: 50.0000 - Payments: 0 Adjustments: Comments: 225.5000 + Current Charges: 325.5000 Total Amount Due:", ReportsATests.Texts(file))
     End Sub
 
     <Fact>

@@ -967,7 +967,7 @@ LANGUAGE sql STABLE AS $$
            r."CashAidTermDate", r.ft, r."IncomeTotal", r.sz, r.rk, r."Percentile", r.fft, r."FamilyFeeEffectiveDate", r."FTFee", r."PTFee", r.tanf, r.single,
            r."ChildID", r."FirstName", r."LastName", r."BirthDate", r.age, r.ct, r."SSN", r."ScheduleID", r."StartDate", r."StopDate", r."ProviderID",
            r."ProviderName", r."ProviderType", r."ClassName", r."ProgramID", r."ProgramName", r.aoc, r.pa1, r.pa2, r.pci, r.pst, r.pzi, r.agency,
-           row_number() OVER (), r.div, "criFamilyID"
+           dense_rank() OVER (ORDER BY r."FamilyID"), r.div, "criFamilyID"
     FROM r
     WHERE coalesce("criReportFormat", 1) <> 3 OR r."ProviderID" IS NOT NULL
     ORDER BY CASE coalesce("criReportFormat", 1) WHEN 2 THEN r."FamilyID"::text WHEN 3 THEN r."ProviderID"::text
@@ -1670,7 +1670,7 @@ CREATE TYPE "rptcFamilyFeeStatementRow" AS ("AgencyName" text, "AgencyAddress" t
 CREATE OR REPLACE FUNCTION "rptcFamilyFeeStatementRows"(fam integer, inv integer, src integer, baltype integer, agency integer, tt integer,
     term integer, prog integer, spec integer, void integer, prov integer, limitprog boolean, ref text, div integer, s timestamp, e timestamp, paperless integer)
 RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
-    WITH x AS (SELECT x.*, sum(x."Charges" - x."Credit") OVER (PARTITION BY x."FamilyID") + max(x."PriorCharges") OVER (PARTITION BY x."FamilyID") due,
+    WITH x AS (SELECT x.*, sum(x."Charges" - x."Credit") OVER (PARTITION BY x."FamilyID") + sum(x."PriorCharges") OVER (PARTITION BY x."FamilyID") due,
                       sum(x."CurrentCharges") OVER (PARTITION BY x."FamilyID") cursum, sum(x."Credit") OVER (PARTITION BY x."FamilyID") paysum
                FROM "srptFamilyFeeStatement"(fam, inv, src, baltype, agency, tt, term, prog, spec, void, prov, limitprog, ref, div, s, e, paperless) x)
     SELECT (jsonb_populate_record(NULL::"rptcFamilyFeeStatementRow", to_jsonb(x) || jsonb_build_object(
@@ -1678,7 +1678,7 @@ RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
                'Division', d."Division", 'Spanish', coalesce(f."Spanish", false), 'Payments', x."Credit", 'Adjustments', 0, 'PaymentsSum', x.paysum,
                'AdjustmentsSum', 0, 'Total', x."Charges" - x."Credit", 'Current', x."CurrentCharges", 'DetailType', 1, 'GroupCounter', 1,
                'PriorTotal', x."PriorCharges", 'PriorChargesAdjustments', x."PriorCharges", 'CurrentTotal', x.cursum, 'TotalCurrentCharges', x.cursum,
-               'TotalPriorCharges', max(x."PriorCharges") OVER (PARTITION BY x."FamilyID"), 'TotalAmount', x.due, 'FinalTotalDue', x.due,
+               'TotalPriorCharges', sum(x."PriorCharges") OVER (PARTITION BY x."FamilyID"), 'TotalAmount', x.due, 'FinalTotalDue', x.due,
                'OverallTotal', x.due, 'FeeTotal', x.due, 'CreditBalance', CASE WHEN x.due < 0 THEN -x.due ELSE 0 END,
                'StartDate', s, 'StopDate', e, 'FeeDueDate', e, 'BillingChildID', x."ChildID",
                'ChildNames', kids.n, 'FamilyFeeStatementChildrenString', kids.n,
@@ -1725,12 +1725,17 @@ BEGIN
             "criProviderID" integer DEFAULT NULL, "criLimitToProgram" boolean DEFAULT false, "criReferenceNum" text DEFAULT NULL, "criDivisionID" integer DEFAULT 0,
             "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criPaperless" integer DEFAULT 2%s)
             RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $f$
-            SELECT * FROM "rptcFamilyFeeStatementRows"("criFamilyID", "criInvoiceID", "criDataSource", "criBalanceType", "criAgencyID", "criTransactionTypeID",
+            SELECT %s FROM "rptcFamilyFeeStatementRows"("criFamilyID", "criInvoiceID", "criDataSource", "criBalanceType", "criAgencyID", "criTransactionTypeID",
                 "criFamilyTerminatedStatus", "criProgramID", "criSpecialistID", "criVoid", "criProviderID", "criLimitToProgram", "criReferenceNum",
-                "criDivisionID", "criStartDate", "criStopDate", "criPaperless") $f$',
+                "criDivisionID", "criStartDate", "criStopDate", "criPaperless") r $f$',
             n, CASE n WHEN 'srptFamilyFeeStatement_ZenvoTra' THEN ', "criPreviousStatementDate" timestamp DEFAULT NULL'
                       WHEN 'srptFamilyFeeStatement_GARLAVIO' THEN ', "criLimitFamFeeTransactions" boolean DEFAULT false, "criLimitStartDate" timestamp DEFAULT NULL, '
-                                                                 || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END);
+                                                                 || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END,
+            -- These two layouts read the prior charges, payments, adjustments and current charges in the family footer, from
+            -- the family's last line: each line carries the family's.
+            CASE WHEN n IN ('srptFamilyFeeStatement_Beanstalk', 'srptFamilyFeeStatement_MimeNo')
+                 THEN '(jsonb_populate_record(r, jsonb_build_object(''PriorCharges'', r."TotalPriorCharges", ''CurrentCharges'', r."TotalCurrentCharges",
+                       ''Payments'', r."PaymentsSum", ''Adjustments'', r."AdjustmentsSum"))).*' ELSE '*' END);
     END LOOP;
 END
 $$;
