@@ -661,19 +661,21 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""5551234567""", page)
     End Sub
 
-    ''' <summary>A compliance with its chosen task and a review reminder, added from the compliance Add page: listed on the
-    ''' family's compliance tab, the task marked complete (today), the due date changed, and both deleted.</summary>
+    ''' <summary>A compliance with its two chosen tasks and a review reminder, added from the compliance Add page: listed on the
+    ''' family's compliance tab, its Edit opened in place there, a task marked complete (today) and the due date changed
+    ''' in place, and both deleted.</summary>
     <Fact>
     Public Sub ComplianceWithTasksAndReminderIsAddedCompletedAndDeleted()
         Dim id = AddFamily("Cmp" & TestData.UniqueText())
         Dim taskName = "Task " & TestData.UniqueText()
         Dim task = CInt(Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('" & taskName & "', true, false, false) RETURNING ""ComplianceTaskID"""))
+        Dim task2 = CInt(Sql("INSERT INTO ""tlkpComplianceTask"" (""ComplianceTask"", ""Family"", ""Provider"", ""Schedule"") VALUES ('ID " & taskName & "', true, false, false) RETURNING ""ComplianceTaskID"""))
         Dim path = "/CaseManagement/Family/" & id & "/Compliance/"
         Dim add = Site.GetPage(path & "Add")
         Assert.Contains("name=""AllowedFamilyCompliances"" value=""" & task & """", add)
-        ' Create answers with the list (a fragment), which the page shows in place.
+        ' Create answers with the list (a fragment), which the page shows in place; care.js sends the two ticked tasks as one value.
         Assert.Contains("<form data-call method=""post"" action=""" & path & "Create""", add)
-        Assert.Contains(taskName, PageCalls.CallForm(Site, add, path & "Create", "DueDate", "05/01/2026", "AllowedFamilyCompliances", task.ToString(), task.ToString(), "pay stubs"))
+        Assert.Contains("ID " & taskName, PageCalls.CallForm(Site, add, path & "Create", "DueDate", "05/01/2026", "AllowedFamilyCompliances", task & "," & task2, task.ToString(), "pay stubs", task2.ToString(), "card"))
         Dim memo = "Review " & TestData.UniqueText()
         Site.Post(path & "CreateReminder", "ReviewDate", "06/01/2026", "ReviewMemo", memo, "CompletionDate", "", "SpecialistID", "")
         Dim tab = Site.GetPage("/CaseManagement/Family/Compliance/" & id)
@@ -681,9 +683,13 @@ Public Class FamilyScreenTests
         Assert.Contains(memo, tab)
 
         Dim complianceID = CInt(Sql("SELECT ""FamilyComplianceID"" FROM ""tblFamilyCompliance"" WHERE ""FamilyID"" = " & id))
-        Dim taskID = CInt(Sql("SELECT ""FamilyComplianceTaskID"" FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID))
-        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, Site.GetPage(path & "Edit/" & complianceID), "/Tasks/MarkComplete/" & taskID))
-        Assert.Contains("value=""05/15/2026""", Site.Post(path & "Update?ID=" & complianceID, "DueDate", "05/15/2026", "SpecialistID", ""))
+        Assert.Equal("card pay stubs", Sql("SELECT string_agg(""Memo"", ' ' ORDER BY ""Memo"") FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID))
+        Dim taskID = CInt(Sql("SELECT ""FamilyComplianceTaskID"" FROM ""tblFamilyComplianceTask"" WHERE ""FamilyComplianceID"" = " & complianceID & " AND ""ComplianceTaskID"" = " & task))
+        ' The list's Edit opens in place (a data-call GET), and the compliance's Mark complete and Save there answer in place.
+        Dim edit = PageCalls.CallForm(Site, tab, path & "Edit/" & complianceID)
+        Assert.Contains("<form data-call method=""post"" action=""" & path & "Update?ID=" & complianceID & """", edit)
+        Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, edit, "/Tasks/MarkComplete/" & taskID))
+        Assert.Contains("value=""05/15/2026""", PageCalls.CallForm(Site, edit, path & "Update", "DueDate", "05/15/2026"))
         Assert.Contains("(done " & Date.Today.ToShortDateString() & ")", Site.GetPage("/CaseManagement/Family/Compliance/" & id))
 
         Assert.Equal("Done" & id, Site.Post(path & "Delete?ID=" & complianceID))

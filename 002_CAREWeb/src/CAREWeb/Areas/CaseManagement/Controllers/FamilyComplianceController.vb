@@ -184,8 +184,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Dim _CAREEntities = _FamilyRepository.Entities
 
                 ' The compliance is saved first so its ID exists before the task rows that point
-                ' to it are added. Each selected value must parse as an Integer task ID.
-                Dim selectedComplianceTask = FamilyComplianceData.GetValues("AllowedFamilyCompliances")
+                ' to it are added. The ticked task IDs come joined by commas; each must parse as an Integer task ID.
+                Dim selectedComplianceTask = FamilyComplianceData("AllowedFamilyCompliances").Split(","c)
                 For Each ust As Integer In selectedComplianceTask
                     ' Each task's memo comes from a form field named by that task's ID, so task 7
                     ' reads its memo from the field "7".
