@@ -102,16 +102,31 @@ Public Class ChildProviderScreenTests
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlnkChildImmunization"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
-    ''' <summary>J004, J011, J012: a child's page opens its fragments in place: the brothers and sisters to copy its emergency
-    ''' contacts to, the employers to take a company name from, a school's hours.</summary>
+    ''' <summary>J004, J011: a child's page opens its fragments in place: the brothers and sisters to copy its emergency
+    ''' contacts to, the employers to take a company name from.</summary>
     <Theory>
     <InlineData("Child/EmergencyContactInfo/{0}", "CopyCriteria", "ChildId={0}", "CopyToOtherChildren")>
     <InlineData("ChildSchedule/List?childID={0}", "CompanyLookUp", "", "<ul>")>
-    <InlineData("Child/School/{0}", "SchoolHoursPerSchool", "schoolID=0", "School hours (if applicable)")>
     Public Sub ChildPageOpensItsFragmentsInPlace(page As String, action As String, query As String, answer As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
         Dim url = ChildProviderData.Joined(Site.GetPage("/CaseManagement/" & String.Format(page, childID)), action)
         Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
+    End Sub
+
+    ''' <summary>J012: a child's school Add fills its track and hours lists with the chosen school's (data-fill on the school),
+    ''' and the row is saved with the ones chosen.</summary>
+    <Fact>
+    Public Sub ChildSchoolIsSavedWithTheChosenSchoolsTrackAndHours()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()), name = TestData.UniqueText()
+        Dim school = AttendanceFeeData.Scalar("INSERT INTO ""tblSchool"" (""SchoolID"", ""SchoolName"", ""Inactive"") SELECT coalesce(max(""SchoolID""), 0) + 1, @p0, false FROM ""tblSchool"" RETURNING ""SchoolID""", name).ToString()
+        Dim track = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSchoolTrack"" (""SchoolTrackID"", ""SchoolTrack"", ""SchoolID"", ""Inactive"") SELECT coalesce(max(""SchoolTrackID""), 0) + 1, @p0, @p1, false FROM ""tlkpSchoolTrack"" RETURNING ""SchoolTrackID""", "Track " & name, CInt(school)).ToString()
+        Dim hours = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSchoolHours"" (""SchoolHoursID"", ""SchoolID"", ""SchoolHoursDescription"", ""MondayHours"", ""TuesdayHours"", ""WednesdayHours"", ""ThursdayHours"", ""FridayHours"") " &
+            "SELECT coalesce(max(""SchoolHoursID""), 0) + 1, @p1, @p0, true, true, true, true, true FROM ""tlkpSchoolHours"" RETURNING ""SchoolHoursID""", "Hours " & name, CInt(school)).ToString()
+        Dim add = Site.GetPage("/CaseManagement/Child/" & childID & "/School/Add")
+        Assert.Contains("value=""" & track & """>Track " & name & "<", Site.Post(ChildProviderData.Joined(add, "SchoolTracksPerSchool"), "SchoolID", school))
+        Assert.Contains("value=""" & hours & """>Hours " & name & "<", Site.Post(ChildProviderData.Joined(add, "SchoolHoursPerSchool"), "SchoolID", school))
+        Site.Post("/CaseManagement/Child/" & childID & "/School/Create", "ChildID", childID.ToString(), "SchoolID", school, "SchoolTrackID", track, "SchoolHoursID", hours, "StartDate", "01/05/2026", "StopDate", "")
+        Assert.Equal(track & ":" & hours, CStr(AttendanceFeeData.Scalar("SELECT concat(""SchoolTrackID"", ':', ""SchoolHoursID"") FROM ""tlnkChildSchool"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
     ''' <summary>J008: a program is added on the child's program tab; a notice of action is generated for the child's family from

@@ -11,6 +11,8 @@
     ' ClassroomID on ProviderClassroomLogNote; else whose X's words stand in it in order: SchoolTrackTemplateID on
     ' SchoolTrackVacationTemplate) starts as the parent.
     Dim parentId = CInt(If(ViewData("parentId"), 0)), screen = CStr(ViewContext.RouteData.Values("controller"))
+    ' A screen's own attributes for a field or list (ViewData "FieldAttributes_<name>"), such as the data helper that fills it (care.js data-fill).
+    Dim screenAttributes = Function(name As String) If(TryCast(ViewData("FieldAttributes_" & name), IDictionary(Of String, Object)), New Dictionary(Of String, Object))
     Dim parentKey = If(Model Is Nothing, Nothing, Model.GetType().GetProperties().Select(Function(q) q.Name).Where(Function(n) n.Length > 2 AndAlso n.EndsWith("ID") AndAlso screen Like "*" & System.Text.RegularExpressions.Regex.Replace(n.Substring(0, n.Length - 2), "(?<=[a-z])(?=[A-Z])", "*") & "*").OrderByDescending(Function(n) screen.Contains(n.Substring(0, n.Length - 2))).ThenByDescending(Function(n) screen.StartsWith(n.Substring(0, n.Length - 2))).ThenByDescending(Function(n) n.Length).FirstOrDefault())
 %>
 <% If Model IsNot Nothing Then %>
@@ -45,15 +47,14 @@
 <%      ElseIf choices IsNot Nothing Then
             ' The select shows the record's value: DropDownList would take ViewData(p.Name), the list itself, as it.
             If Not ViewData.ModelState.ContainsKey(p.Name) Then ViewData.ModelState.SetModelValue(p.Name, New ValueProviderResult(text, text, Nothing)) %>
-            <%= Html.DropDownList(p.Name, choices.Select(Function(c) New SelectListItem With {.Value = c.Value, .Text = c.Text, .Selected = c.Value = text}), "") %>
+            <%= Html.DropDownList(p.Name, choices.Select(Function(c) New SelectListItem With {.Value = c.Value, .Text = c.Text, .Selected = c.Value = text}), "", screenAttributes(p.Name)) %>
 <%      ElseIf pt Is GetType(Boolean) Then %>
             <%= Html.CheckBox(p.Name, CBool(If(value, False))) %>
 <%      Else %>
 <%          ' A date or number that cannot be nothing is marked data-required: its rules (care.js) then fail when it is empty.
             Dim attributes As New Dictionary(Of String, Object) From {{"class", If(pt Is GetType(Date), "date", If(pt.IsPrimitive OrElse pt Is GetType(Decimal), "number", "text"))}}
             If p.PropertyType.IsValueType AndAlso pt Is p.PropertyType Then attributes("data-required") = "data-required"
-            ' A screen's own attributes for the field (ViewData "FieldAttributes_<name>"), such as the data helper that fills it (care.js data-fill).
-            For Each a In If(TryCast(ViewData("FieldAttributes_" & p.Name), IDictionary(Of String, Object)), New Dictionary(Of String, Object)) : attributes(a.Key) = a.Value : Next %>
+            For Each a In screenAttributes(p.Name) : attributes(a.Key) = a.Value : Next %>
             <%= Html.TextBox(p.Name, text, attributes) %>
 <%      End If %>
         </td>

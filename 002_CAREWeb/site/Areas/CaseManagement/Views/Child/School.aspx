@@ -3,5 +3,4 @@
 <% Html.RenderPartial("_Child", Model) %>
 <p><a href="<%= Url.Action("Add", "ChildSchool", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ChildSchool", New With {.parentId = Model.ID}) %>
 <form data-call method="get" action="<%= Url.Action("SchoolDetail", "ChildSchool") %>"><%= Html.Hidden("id", Model.ID) %><input type="submit" value="School detail" /></form>
-<form data-call method="get" action="<%= Url.Action("SchoolHoursPerSchool", "ChildSchool") %>"><label>School ID <input type="text" name="schoolID" data-required="data-required" /></label> <input type="submit" value="School hours" /></form>
 </asp:Content>
