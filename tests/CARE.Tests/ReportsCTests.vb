@@ -111,8 +111,8 @@ Public Class ReportsCTests
         AssertPdf(receipts, "Pat Fam" & T, "R" & T, "RECEIPT", "61.0000", "62.0000")
         Assert.DoesNotContain("(PP" & Fam & ")", receipts)
         ' The register is printed from the fee queue's criteria (Print register): the fees of February and March, 150 twice and 75.50.
-        ' It takes no invoice date: the page's rules (the Post's) are not checked for it (formnovalidate), the date's field opening empty.
-        Dim register = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeQueue"), "formnovalidate formaction=""([^""]+)"">Print register").Groups(1).Value
+        ' It takes no invoice date: only the invoice date's rules (the Post's) are left out for it, those of its start and stop dates are kept.
+        Dim register = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeQueue"), "data-novalidate=""InvoiceDate"" formaction=""([^""]+)"">Print register").Groups(1).Value
         AssertPdf(Post(register, "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "02/01/2026",
                        "StopDate", "03/31/2026", "InvoiceDate", ""),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "P" & T, "75.5000", "375.5000")

@@ -332,8 +332,9 @@ var care = (function () {
         var form = e.target;
         if (e.defaultPrevented) return;
         // A form marked novalidate (a search) is not checked against the rules of the records it finds, nor one sent by a button
-        // marked formnovalidate (a print that needs none of what the page's other actions require).
-        var messages = form.noValidate || (e.submitter && e.submitter.formNoValidate) ? [] : check((window.careRules || []).concat(JSON.parse(form.getAttribute("data-rules") || "[]")), function (f) { return fieldValues(form, f); }, function (f) {
+        // against the rules of the fields that the button names in data-novalidate (a print that needs none of what the page's other actions require of them).
+        var skip = ((e.submitter && e.submitter.getAttribute("data-novalidate")) || "").toLowerCase().split(/\s+/);
+        var messages = form.noValidate ? [] : check((window.careRules || []).concat(JSON.parse(form.getAttribute("data-rules") || "[]")), function (f) { return skip.indexOf(f.toLowerCase()) < 0 ? fieldValues(form, f) : null; }, function (f) {
             return [].some.call(form.elements, function (el) { return named(el, f) && el.hasAttribute("data-required"); });
         });
         // A field marked data-required (a value the record or action cannot leave empty) is refused empty, whether or not a rule names it.

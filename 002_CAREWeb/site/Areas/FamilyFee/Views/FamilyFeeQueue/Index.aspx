@@ -6,6 +6,6 @@
     <% Html.RenderPartial("_Criteria") %>
     <p><button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button> <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Submit") %>">Post</button>
        <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Clear") %>">Delete the filtered set</button>
-       <button form="criteria" formmethod="post" formtarget="_blank" formnovalidate formaction="<%= Url.Action("DisplayReport", "FamilyFeeRegisterReport", New With {.Area = "Reports"}) %>">Print register</button>
+       <button form="criteria" formmethod="post" formtarget="_blank" data-novalidate="InvoiceDate" formaction="<%= Url.Action("DisplayReport", "FamilyFeeRegisterReport", New With {.Area = "Reports"}) %>">Print register</button>
        <% If ViewData("FFHistoryRights") IsNot Nothing AndAlso ViewData("FFHistoryRights").CanView Then %><%= Html.ActionLink("Fee history", "Index", "FamilyFeeHistory")%><% End If %></p>
 </asp:Content>
