@@ -381,8 +381,13 @@ Public Class AttendanceFeeScreenTests
     Public Sub J083_J156_TheStatementIsPrintedFromItsPageForItsMonth()
         Dim d As New AttendanceFeeData
         d.PostMarchFees()
-        Dim statement = PageCalls.CallForm(Site, Site.GetPage("/FamilyFee/FamilyFeeHistory"), "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
-        Assert.Contains("name=""Month"" value=""4""", statement)
+        ' The month and year that the statement's date is built from are refused empty on both pages.
+        Dim history = Site.GetPage("/FamilyFee/FamilyFeeHistory")
+        Assert.Contains("name=""SelectedMonth"" data-required=""data-required""", history)
+        Assert.Contains("name=""SelectedYear"" data-required=""data-required""", history)
+        Dim statement = PageCalls.CallForm(Site, history, "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
+        Assert.Contains("name=""Month"" data-required=""data-required"" value=""4""", statement)
+        Assert.Contains("name=""Year"" data-required=""data-required"" value=""2025""", statement)
         Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         Dim form = Regex.Match(statement, "<form method=""post"" action=""([^""]*FamilyFeeStatementReport[^""]*)"">.*?</form>", RegexOptions.Singleline)
         Dim fields = FormFields(form.Value).ToList()
@@ -458,8 +463,10 @@ Public Class AttendanceFeeScreenTests
         Finally
             Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "0")
         End Try
-        ' The family that ListByDateRange takes as an Integer is refused empty on the page.
-        Assert.Contains("<input name=""FamilyID"" data-required=""data-required"" />", Site.GetPage("/FamilyFee/FamilyFeeProjectionResult"))
+        ' The family that ListByDateRange takes as an Integer, and its dates, are refused empty on the page.
+        Dim index = Site.GetPage("/FamilyFee/FamilyFeeProjectionResult")
+        Assert.Contains("<input name=""FamilyID"" data-required=""data-required"" />", index)
+        Assert.Matches("(?s)name=""StartDate"" data-required=""data-required"".*name=""StopDate"" data-required=""data-required""", index)
         Dim page = Site.GetPage($"/FamilyFee/FamilyFeeProjectionResult/ListByDateRange?FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025")
         Assert.Equal("84.00", Value(page, "linestotal"))
         ' A line opens and saves by the key that the inherited Edit(id) and Update(id) take.

@@ -17,5 +17,5 @@
         <input type="submit" value="Search" />
     </form>
     <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Statement print format" /></form>
-    <form method="get" action="<%= Url.Action("ShowCriteriaForm") %>"><label>Division ID <input name="DivisionID" value="1" /></label> <label>Month <input name="SelectedMonth" value="<%= Date.Today.Month %>" /></label> <label>Year <input name="SelectedYear" value="<%= Date.Today.Year %>" /></label> <input type="submit" value="Statement" /></form>
+    <form method="get" action="<%= Url.Action("ShowCriteriaForm") %>"><label>Division ID <input name="DivisionID" value="1" /></label> <label>Month <input name="SelectedMonth" data-required="data-required" value="<%= Date.Today.Month %>" /></label> <label>Year <input name="SelectedYear" data-required="data-required" value="<%= Date.Today.Year %>" /></label> <input type="submit" value="Statement" /></form>
 </asp:Content>

@@ -25,7 +25,7 @@
            FamilyFeeStatementReportFormat.IxroTo, FamilyFeeStatementReportFormat.GARLAVIO}.Contains(f) %>
     <form method="post" action="<%= Url.Action("DisplayReport", "FamilyFeeStatementReport", New With {.Area = "Reports"}) %>">
         <label>Division ID <input name="<%= If(byMonth, "DivisionID", "DivisionID_SubForm") %>" value="<%= ViewData("DivisionID_SubForm") %>" /></label> <label>Family ID <input name="FamilyID" /></label>
-        <% If byMonth Then %><label>Month <input name="Month" value="<%= CDate(ViewData("StartDate")).Month %>" /></label> <label>Year <input name="Year" value="<%= CDate(ViewData("StartDate")).Year %>" /></label><% End If %>
+        <% If byMonth Then %><label>Month <input name="Month" data-required="data-required" value="<%= CDate(ViewData("StartDate")).Month %>" /></label> <label>Year <input name="Year" data-required="data-required" value="<%= CDate(ViewData("StartDate")).Year %>" /></label><% End If %>
         <% If f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label><input type="checkbox" name="LimitFamFeeTransactions_subForm" value="true" /> Limit the fee lines to</label><% End If %>
         <% If Not byMonth OrElse f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label>Start <input name="StartDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StopDate_subForm") %>" /></label><% End If %>
         <input type="hidden" name="ExportFormat" value="PDF" />
