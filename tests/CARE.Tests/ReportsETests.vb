@@ -273,7 +273,7 @@ Public Class ReportsETests
     <Fact>
     Public Sub J241_ABatchOfTwoProvidersTotalsOnceAndListsOnlyTheGarnishmentWithheld()
         ' A batch of 1,236.00 to this provider and a second, 123.60 withheld from this one and paid to the second, as the posting writes it.
-        Dim batch = Sql(Fill("DO $$ DECLARE b int := (SELECT ""ID"" FROM ""spGetNextID""('BatchID')); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g int; BEGIN
+        Dim batch = Sql(Fill("DO $$ DECLARE b int := (SELECT max(""BatchID"") + 1 FROM ""tblAPLedger""); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g int; BEGIN
             INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
             INSERT INTO ""tblProviderGarnishment"" (""ProviderID"", ""GarnishmentType"", ""GarnishmentRate"", ""GarnishmentTotal"", ""StartDate"", ""StopDate"", ""PayTo"") VALUES ({Prov}, 2, 123.6, 123.6, '2026-01-01', '2026-12-31', pay) RETURNING ""ProviderGarnishmentID"" INTO g;
             INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
