@@ -10,7 +10,7 @@
     <h2>Attendance Entry</h2>
     <p><%= Html.ActionLink("Monthly", "Index", New With {.AttendanceView = 1})%> | <%= Html.ActionLink("Daily", "Index", New With {.AttendanceView = 2})%> |
        <%= Html.ActionLink("Bulk", "Index", New With {.AttendanceView = 3})%> | <%= Html.ActionLink("Month and classroom", "Index", New With {.AttendanceView = 4})%></p>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <form id="criteria" method="post">
         <input type="hidden" name="View" value="<%= v %>" />
     <% If v = 2 Then %>

@@ -5,7 +5,7 @@
     <h2>Attendance History</h2>
     <p><%= Html.ActionLink("Monthly", "Index", New With {.AttendanceView = 1})%> | <%= Html.ActionLink("Daily", "Index", New With {.AttendanceView = 2})%></p>
     <form data-call method="get" action="<%= Url.Action("DeleteDateCriteria") %>"><input type="submit" value="Dates to delete" /></form>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <%-- Show opens the history in place (data-call); the names and the child's providers are filled as the IDs change (data-fill). --%>
     <form data-call id="criteria" method="get" action="<%= Url.Action(If(v = 2, "ShowDetail_Daily", "ShowDetail")) %>">
     <% Dim child = "<span data-fill=""" & Url.Action("PopulateChildName") & """ data-get data-on=""ChildID""></span>"

@@ -1,7 +1,7 @@
 <%@ Page Title="Cash Receipt Entry" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Cash Receipt Entry</h2>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <form id="receipt" method="get">
         <input type="hidden" name="UserID" value="<%= ViewData("UserID") %>" />
         <%-- Names, the family's reference numbers, a receipt's values and what remains of it are filled as the fields change (data-fill). --%>

@@ -1,7 +1,7 @@
 <%@ Page Title="Family Fee Adjustments" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Family Fee Adjustments</h2>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <% ViewData("Criteria") = "<label>Program group ID <input name=""ProgramGroupID"" /></label> <input type=""hidden"" name=""Variable"" value=""0"" /> <label>Transaction date <input name=""TransactionDate"" value=""" & Date.Today.ToString("MM/dd/yyyy") & """ /></label>" %>
     <% Html.RenderPartial("_Criteria") %>
     <p><button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Calculate") %>">Calculate</button> <button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button>

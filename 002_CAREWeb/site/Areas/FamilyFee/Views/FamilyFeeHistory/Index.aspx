@@ -1,7 +1,7 @@
 <%@ Page Title="Family Fee History" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Family Fee History</h2>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <form method="get" action="<%= Url.Action("ShowSummary") %>">
         <label>Division ID <input name="divisionID" value="0" /></label> <label>Family ID <input name="familyID" value="<%= ViewData("FamilyID") %>" /></label> <span data-fill="<%= Url.Action("PopulateFamilyName") %>" data-get data-on="familyID"></span>
         <label>Invoice ID <input name="invoiceID" value="<%= ViewData("InvoiceID") %>" /></label> <%= Html.ActionLink("Invoice numbers", "InvoiceNumberList", New With {.dataSource = 1})%>

@@ -1,7 +1,7 @@
 <%@ Page Title="Family Fee Queue" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Family Fee Queue</h2>
-    <p>Accounting closing date: <%= Html.Encode(If(ViewData("AccountClosingDate") = Date.MinValue.ToString("d"), "", ViewData("AccountClosingDate")))%></p>
+    <% Html.RenderPartial("_AccountClosingDate") %>
     <% ViewData("Criteria") = " Total: <span data-fill=""" & Url.Action("UpdateTotals") & """ data-get data-with='{""famID"":""FamilyID""}' data-on=""DivisionID FamilyID ChildID ProgramID SpecialistID ProviderID StartDate StopDate""></span>" %>
     <% Html.RenderPartial("_Criteria") %>
     <p><button form="criteria" data-call formaction="<%= Url.Action("ShowDetail") %>">Show</button> <button form="criteria" data-call formmethod="post" formaction="<%= Url.Action("Submit") %>">Post</button>
