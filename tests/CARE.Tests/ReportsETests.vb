@@ -128,6 +128,17 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub J240_VoucherHistoryFootersCountTheChildrenFamiliesAndProviders()
+        ' The provider's three lines are of one child, one family and one provider, in every layout that prints the counts.
+        For Each grouping In {1, 2, 3, 4, 5}
+            Dim file = Report("/Reports/VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=" & grouping)
+            For Each label In {"Total Children Serviced:", "Total Families:", "Total Providers:"}
+                Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(file, "\(" & label & "\) Tj[^(]*\(([^)]*)\)").Groups(1).Value)
+            Next
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J213_J243_CriteriaFormsOpen()
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
@@ -287,6 +298,8 @@ Public Class ReportsETests
         Dim garnishments = Report("/Reports/VoucherReport/PrintGarnishmentReport", form)
         AssertPdf(garnishments, "Provider {T}/AP{T}|Second {T}/AP{T}|123.6000")
         Assert.DoesNotContain("(-123.6000)", garnishments)
+        ' One provider garnished of the batch's two: the count printed before its label.
+        Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(garnishments, "\(([^()]*)\) Tj[^(]*\(Provider Count:\)").Groups(1).Value)
     End Sub
 
     <Fact>

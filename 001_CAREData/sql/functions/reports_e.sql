@@ -337,10 +337,10 @@ SELECT NULL::text AS "ProgramName",
        NULL::timestamp AS "StartDate",
        NULL::timestamp AS "StopDate",
        NULL::text AS "ChildName",
-       NULL::numeric AS "ChildTotal",
+       NULL::bigint AS "ChildTotal",
        NULL::timestamp AS "ReportDate",
-       NULL::numeric AS "ProviderTotal",
-       NULL::numeric AS "FamilyTotal",
+       NULL::bigint AS "ProviderTotal",
+       NULL::bigint AS "FamilyTotal",
        NULL::integer AS "ProviderID",
        NULL::text AS "ProviderName",
        NULL::text AS "ProviderType",
@@ -389,7 +389,7 @@ SELECT NULL::text AS "ProgramName",
 LIMIT 0;
 
 -- J240: the provider payments (current or archived) of the fiscal year, up to the report date, within the criteria, with
--- their totals by provider, family and child (a child's total in its service month for the child-month grouping); the
+-- the counts of the children, providers and families that the report holds (ChildTotal, ProviderTotal, FamilyTotal); the
 -- report date, where none is given, is today's.
 CREATE OR REPLACE FUNCTION "rpteVoucherHistory"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
@@ -436,11 +436,12 @@ LANGUAGE sql STABLE AS $$
           AND ("criVoucherDateStart" IS NULL OR a."LedgerDate" >= "criVoucherDateStart") AND ("criVoucherDateStop" IS NULL OR a."LedgerDate" < "criVoucherDateStop" + interval '1 day')
           AND ("criServDateStart" IS NULL OR a."StopDate" >= "criServDateStart") AND ("criServDateStop" IS NULL OR a."StartDate" <= "criServDateStop")
           AND ("criControlNumberStart" IS NULL OR a."ControlNumber" >= "criControlNumberStart") AND ("criControlNumberStop" IS NULL OR a."ControlNumber" <= "criControlNumberStop")
-          AND NOT (coalesce("criExcludeGarnishments", false) AND a."ProviderGarnishmentID" IS NOT NULL))
+          AND NOT (coalesce("criExcludeGarnishments", false) AND a."ProviderGarnishmentID" IS NOT NULL)),
+    h AS (SELECT * FROM r WHERE ("criPayeeStart" IS NULL OR r.payee >= "criPayeeStart") AND ("criPayeeStop" IS NULL OR r.payee <= "criPayeeStop"))
     SELECT r."ProgramName", r."LedgerDate", r."PaymentType", r."RateType", r."CareTime", r."CareTimeID", r."Rate", r."Units", r."Total", r."FamilyID", r."ChildID",
            r."StartDate", r."StopDate", r.child,
-           sum(r."Total") OVER (PARTITION BY r."ChildID", CASE WHEN "criGrouping" = 5 THEN date_trunc('month', r."StartDate") END),
-           coalesce("criReportDate", current_date), sum(r."Total") OVER (PARTITION BY r."ProviderID"), sum(r."Total") OVER (PARTITION BY r."FamilyID"),
+           (SELECT count(DISTINCT "ChildID") FROM h),
+           coalesce("criReportDate", current_date), (SELECT count(DISTINCT "ProviderID") FROM h), (SELECT count(DISTINCT "FamilyID") FROM h),
            r."ProviderID", r."ProviderName", r."ProviderType", r."TaxID", r."ProviderAPID",
            (SELECT count(DISTINCT x."ChildID") FROM r x WHERE x."ProviderID" = r."ProviderID"), r."VoucherID", r."CheckNumber", r.payee,
            CASE WHEN r."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, r."BatchID", (SELECT min(x."LedgerDate") FROM r x WHERE x."BatchID" = r."BatchID"),
@@ -454,8 +455,7 @@ LANGUAGE sql STABLE AS $$
            (SELECT "Division" FROM "tlkpDivision" WHERE "DivisionID" = "criDivisionID"),
            (SELECT "ProviderType" FROM "tlkpProviderType" WHERE "ProviderTypeID" = "criProviderTypeID"),
            (SELECT "PaymentType" FROM "tlkpPaymentType" WHERE "PaymentTypeID" = "criPaymentTypeID"), "criProviderAPID"
-    FROM r
-    WHERE ("criPayeeStart" IS NULL OR r.payee >= "criPayeeStart") AND ("criPayeeStop" IS NULL OR r.payee <= "criPayeeStop")
+    FROM h r
 $$;
 
 -- J240: the voucher history by provider.
@@ -1468,7 +1468,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY v."BatchID", 10
 $$;
 
--- J241: the garnishments withheld from the providers' payments, a line a garnishment and program, with who is paid.
+-- J241: the garnishments withheld from the providers' payments, a line a garnishment and program, with who is paid and
+-- the count of the providers garnished (ProviderCount, on every line: a provider's dense ranks up and down add to it plus one).
 CREATE OR REPLACE FUNCTION "srptProviderGarnishment"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1484,7 +1485,7 @@ CREATE OR REPLACE FUNCTION "srptProviderGarnishment"("criDivisionID" integer DEF
 RETURNS TABLE ("ProviderCount" bigint, "ProviderGarnishmentAmount" numeric, "ProgramID" integer, "ProgramName" text, "StartDate" timestamp,
                "StopDate" timestamp, "ProviderName" text, "ProviderAPID" text, "PayToName" text, "PayToAPID" text)
 LANGUAGE sql STABLE AS $$
-    SELECT max(v."ProviderCount"), -sum(v."Total"), v."ProgramID", v."ProgramName", min(v."StartDate"), max(v."StopDate"), v."ProviderName",
+    SELECT dense_rank() OVER (ORDER BY g."ProviderID") + dense_rank() OVER (ORDER BY g."ProviderID" DESC) - 1, -sum(v."Total"), v."ProgramID", v."ProgramName", min(v."StartDate"), max(v."StopDate"), v."ProviderName",
            v."ProviderAPID", coalesce(pay."PayeeName", pay."ProviderName"), pay."ProviderAPID"
     FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
     JOIN "tblProviderGarnishment" g ON g."ProviderGarnishmentID" = v."ProviderGarnishmentID" AND g."ProviderID" = v."ProviderID"
