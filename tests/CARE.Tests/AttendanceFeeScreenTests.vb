@@ -376,7 +376,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     ''' <summary>J083, J156: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
-    ''' of that month (the standard format reads the month from Month and Year).</summary>
+    ''' of that month (the standard format reads the month from Month and Year), and the other formats' page the fields their layouts read.</summary>
     <Fact>
     Public Sub J083_J156_TheStatementIsPrintedFromItsPageForItsMonth()
         Dim d As New AttendanceFeeData
@@ -396,6 +396,22 @@ Public Class AttendanceFeeScreenTests
         Assert.StartsWith("%PDF", pdf)
         Assert.Contains(name, pdf)
         Assert.Contains("(From 4/1/2025 To 4/30/2025)", pdf)
+        ' The other formats' page offers what their layouts read: GARNEVIA (17) the remittance instructions saved on the page and
+        ' the due date it parses, refused empty; SELVITOR (8) its header and the due date, and the start that it converts, refused empty.
+        Dim reopen = Function() PageCalls.CallForm(Site, history, "ShowCriteriaForm", "DivisionID", "1", "SelectedMonth", "4", "SelectedYear", "2025")
+        Try
+            AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '17' WHERE ""OptionName"" = 'FamilyFeeStatement'")
+            PageCalls.CallForm(Site, reopen(), "SaveReport", "remittanceInstructions", "Pay at the desk")
+            statement = reopen()
+            Assert.Contains("name=""DueDate"" data-required=""data-required""", statement)
+            Assert.Contains("(Pay at the desk)", PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025"))
+            AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyFeeStatement'")
+            statement = reopen()
+            Assert.Contains("name=""StartDate"" data-required=""data-required""", statement)
+            Assert.Contains("(5/15/2025)", PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025"))
+        Finally
+            AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'FamilyFeeStatement'")
+        End Try
     End Sub
 
     <Fact>

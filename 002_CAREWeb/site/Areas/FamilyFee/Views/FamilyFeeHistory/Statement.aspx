@@ -18,16 +18,30 @@
     </form>
     <%-- The print sends what the chosen format reads (FamilyFeeStatementReportController): the standard format, ZENLELIX, IxroTo,
          GARLAVIO (with its own limit of the fee lines) and any other number take the division and the month from DivisionID, Month
-         and Year; the other formats from DivisionID_SubForm, StartDate and StopDate. --%>
+         and Year; the other formats from DivisionID_SubForm, StartDate and StopDate (refused empty where CDate converts them), and
+         what their layouts read besides: the due date (_DueDate, which GARNEVIA parses), the comments (_Comments), the header
+         (ReportHeader, "2" the receipt; SELVITOR's _Header, 1 the parent fees), the remittance instructions saved above, and
+         ZenvoTra's previous statement date. --%>
     <% Dim n As Integer : Integer.TryParse(ViewData("Format") & "", n)
        Dim f As FamilyFeeStatementReportFormat = n
        Dim byMonth = Not [Enum].IsDefined(GetType(FamilyFeeStatementReportFormat), f) OrElse {FamilyFeeStatementReportFormat.Standard, FamilyFeeStatementReportFormat.ZENLELIX,
-           FamilyFeeStatementReportFormat.IxroTo, FamilyFeeStatementReportFormat.GARLAVIO}.Contains(f) %>
+           FamilyFeeStatementReportFormat.IxroTo, FamilyFeeStatementReportFormat.GARLAVIO}.Contains(f)
+       Dim req = If(byMonth OrElse {FamilyFeeStatementReportFormat.DradeRen, FamilyFeeStatementReportFormat.TaldaNix, FamilyFeeStatementReportFormat.DrateFen,
+           FamilyFeeStatementReportFormat.Placer, FamilyFeeStatementReportFormat.GARNEVIA, FamilyFeeStatementReportFormat.CALNEREL,
+           FamilyFeeStatementReportFormat.ValnoTia_RenroRio, FamilyFeeStatementReportFormat.FENRONOR}.Contains(f), "", " data-required=""data-required""") %>
     <form method="post" action="<%= Url.Action("DisplayReport", "FamilyFeeStatementReport", New With {.Area = "Reports"}) %>">
         <label>Division ID <input name="<%= If(byMonth, "DivisionID", "DivisionID_SubForm") %>" value="<%= ViewData("DivisionID_SubForm") %>" /></label> <label>Family ID <input name="FamilyID" /></label>
         <% If byMonth Then %><label>Month <input name="Month" data-required="data-required" value="<%= CDate(ViewData("StartDate")).Month %>" /></label> <label>Year <input name="Year" data-required="data-required" value="<%= CDate(ViewData("StartDate")).Year %>" /></label><% End If %>
         <% If f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label><input type="checkbox" name="LimitFamFeeTransactions_subForm" value="true" /> Limit the fee lines to</label><% End If %>
-        <% If Not byMonth OrElse f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label>Start <input name="StartDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate<%= If(byMonth, "_subForm", "") %>" value="<%= d("StopDate_subForm") %>" /></label><% End If %>
+        <% If Not byMonth OrElse f = FamilyFeeStatementReportFormat.GARLAVIO Then %><label>Start <input name="StartDate<%= If(byMonth, "_subForm", "") %>"<%= req %> value="<%= d("StartDate_subForm") %>" /></label> <label>Stop <input name="StopDate<%= If(byMonth, "_subForm", "") %>"<%= req %> value="<%= d("StopDate_subForm") %>" /></label><% End If %>
+        <% If Not byMonth AndAlso f <> FamilyFeeStatementReportFormat.NorreZa Then %><label>Due date <input name="DueDate"<%= If(f = FamilyFeeStatementReportFormat.GARNEVIA, " data-required=""data-required""", "") %> /></label><% End If %>
+        <% If {FamilyFeeStatementReportFormat.Beanstalk, FamilyFeeStatementReportFormat.OBTETRA, FamilyFeeStatementReportFormat.Placer, FamilyFeeStatementReportFormat.CALNEREL,
+               FamilyFeeStatementReportFormat.ValnoTia_RenroRio, FamilyFeeStatementReportFormat.MimeNo}.Contains(f) Then %><label>Comments <input name="Comments" value="<%= Html.AttributeEncode(If(f = FamilyFeeStatementReportFormat.CALNEREL, ViewData("SELVITORRemittanceInstructions"), ViewData("RemittanceInstruction"))) %>" /></label><% End If %>
+        <% Dim sv = f = FamilyFeeStatementReportFormat.SELVITOR
+           If sv OrElse {FamilyFeeStatementReportFormat.DorreRix, FamilyFeeStatementReportFormat.SelvaVex, FamilyFeeStatementReportFormat.ZenvoTra, FamilyFeeStatementReportFormat.MimeNo,
+               FamilyFeeStatementReportFormat.FENRONOR}.Contains(f) Then %><label>Header <select name="ReportHeaderVal"><option value="1"><%= If(sv, "Parent Fee Statement", "Family Fee Statement") %></option><option value="2"><%= If(sv, "Ineligible Care", "Family Fee Receipt") %></option></select></label><% End If %>
+        <% If f = FamilyFeeStatementReportFormat.DrateFen OrElse f = FamilyFeeStatementReportFormat.GARNEVIA Then %><label>Remittance instructions <input name="RemittanceInstructions" value="<%= Html.AttributeEncode(ViewData("RemittanceInstruction")) %>" /></label><% End If %>
+        <% If f = FamilyFeeStatementReportFormat.ZenvoTra Then %><label>Previous statement date <input name="PreviousStatementDate" /></label><% End If %>
         <input type="hidden" name="ExportFormat" value="PDF" />
         <input type="submit" value="Print statement" />
     </form>
