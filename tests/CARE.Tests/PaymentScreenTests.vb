@@ -23,9 +23,14 @@ Public Class PaymentScreenTests
     Public Sub ProviderPaymentEntryCalculatesFromAttendanceAndSubmitsToTheQueue()
         Dim c = PaymentCase.Create()
         ' The menu's provider view: its duplicate check reads the provider as ProviderID_filter; the date rules name StartDate_filter.
-        Dim check = Text.RegularExpressions.Regex.Match(Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"), "CheckDuplicatePayment"">.*?</form>", Text.RegularExpressions.RegexOptions.Singleline).Value
+        Dim page = Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1")
+        Dim check = Text.RegularExpressions.Regex.Match(page, "CheckDuplicatePayment"">.*?</form>", Text.RegularExpressions.RegexOptions.Singleline).Value
         Assert.Contains("name=""ProviderID_filter""", check)
         Assert.Contains("id=""StartDate_filter""", check)
+        ' Calculate (which hands the provider on as an Integer) and Submit (which queued the lines at any provider) refuse it empty.
+        Assert.Matches("(?s)CalculatePayment"">(?:(?!</form>).)*name=""ProviderID"" [^>]*data-required", page)
+        Assert.Matches("(?s)SubmitPayment[^>]*>(?:(?!</form>).)*name=""ProviderID_filter"" [^>]*data-required", page)
+        Assert.Equal(2, CountOf(page, "data-required=""data-required"""))
         Dim dates = "startDate=10/1/2026&stopDate=10/31/2026"
         Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
         Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))
@@ -147,6 +152,10 @@ Public Class PaymentScreenTests
         Dim page = Site.GetPage(Area & "FixedPaymentEntry")
         Assert.Contains("""Kind"":""ValidateDate"",""Field"":""StartDate_filter""", page)
         Assert.Contains("name=""StartDate"" id=""StartDate_filter""", page)
+        ' The duplicate check converts the dates: its form refuses them empty (their rules' messages), and runs with them.
+        Assert.Matches("(?s)CheckDuplicatePayment"">(?:(?!</form>).)*id=""StartDate_filter"" [^>]*data-required(?:(?!</form>).)*id=""StopDate_filter"" [^>]*data-required", page)
+        Assert.Equal(2, CountOf(page, "data-required=""data-required"""))
+        Assert.Contains("""duplicatePymnt"":0", PageCalls.CallForm(Site, page, "CheckDuplicatePayment", "ProviderID", c.Provider, "ChildID", c.Child))
         Dim division = Attribute(Attribute(page, "CalculatePayment"" data-checks=""([^""]*)"""), """url"":""([^""]*)""")
         Assert.Contains("""isValid"":true", Site.GetPage(division & "?childID=" & c.Child))
         Assert.Contains("Provider T" & c.Tag, Site.GetPage(Attribute(page, "data-fill=""([^""]*PopulateProviderName)""") & "?providerID=" & c.Provider))
@@ -197,6 +206,8 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.Post(hold, "SelectedItems", items, "hold", "true"))
         Assert.DoesNotContain("<span id=""TotalOnHold"">0.00</span>", Site.GetPage(Area & "ProviderPaymentQueue/ShowDetail?" & criteria))
         Dim queue = Site.GetPage(Area & "ProviderPaymentQueue")
+        ' Each action of the criteria (Show, HoldAll, the duplicate check, Post, PrintAction) takes the division as an Integer: refused empty.
+        Assert.Equal(5, CountOf(queue, "name=""divisionID"" value=""0"" data-required=""data-required"""))
         Assert.Contains("""success""", PageCalls.CallForm(Site, queue, "HoldAll", "childID", c.Child, "hold", "false"))
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""OnHold""")))
         Assert.Contains("""action"":""Form""", PageCalls.CallForm(Site, queue, "PrintAction"))
@@ -255,6 +266,10 @@ Public Class PaymentScreenTests
         Dim summary = Site.GetPage(Attribute(page, "<form data-call method=""get"" action=""([^""]*ShowSummary)""") & $"?DivisionID=0&ChildID={c.Child}&ProgramID=0&ProviderCategory=0&MethodOfPayment=0&Void=0&Exported=0&ExportedForDirectDeposit=0&Payee=2&FixedPayments=2&DisplayPreviouslyPrintedChecks=0&DataSource=1&VoucherDateFrom=12/1/2026&VoucherDateTo=12/31/2026")
         Assert.DoesNotContain("<html", summary)
         Assert.Equal(2, CountOf(summary, "class=""voucher-row"""))
+        ' The search and the export take the division as an Integer, the export the program too: refused empty there (the garnishments' post takes them as they come).
+        Assert.Matches("(?s)ShowSummary"">(?:(?!</form>).)*name=""DivisionID"" value=""0"" data-required", page)
+        Assert.Matches("(?s)ShowExportForm""[^>]*>(?:(?!</form>).)*name=""DivisionID"" value=""0"" data-required(?:(?!</form>).)*name=""ProgramID"" value=""0"" data-required", page)
+        Assert.Equal(3, CountOf(page, "data-required=""data-required"""))
         Assert.Contains($"""{c.Batch}"":""{c.Batch}""", Site.GetPage(Attribute(page, "data-fill=""([^""]*BatchNumberList)""") & "?dataSource=1"))
     End Sub
 
@@ -281,6 +296,8 @@ Public Class PaymentScreenTests
     <Fact>
     Public Sub CheckRegisterOpensTheDirectDepositExportOnlyWhereTheOptionEnablesIt()
         Dim page = Site.GetPage(Area & "CheckRegister")
+        ' The list's Show: ShowList takes the bank account as an Integer, so it is refused empty.
+        Assert.Contains("name=""bankAccountID"" value=""0"" data-required=""data-required""", page)
         Dim check = Text.RegularExpressions.Regex.Match(page, "data-checks='\[\{""url"":""([^""]*)"",""get"":true,""flag"":""enabled"",""ok"":true").Groups(1).Value
         Try
             For Each enabled In {"False", "True"}

@@ -5,7 +5,7 @@
         <label>Check number from <input type="text" name="checkNumberFrom" /></label>
         <label>to <input type="text" name="checkNumberTo" /></label>
         <label>Provider <input type="text" name="providerID" /></label>
-        <label>Bank account <input type="text" name="bankAccountID" value="0" /></label>
+        <label>Bank account <input type="text" name="bankAccountID" value="0" data-required="data-required" /></label>
         <label>Check date from <input type="text" name="checkDateFrom" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
         <label>to <input type="text" name="checkDateTo" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
         <label>Printed from <input type="text" name="datePrintedFrom" /></label>

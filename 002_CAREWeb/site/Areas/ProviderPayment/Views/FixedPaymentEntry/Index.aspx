@@ -4,21 +4,22 @@
     <% If ViewData("ControlNumber") IsNot Nothing AndAlso ViewData("RequiredFieldsEntered") = True Then %>
     <p class="notice">Submitted under control number <%= Html.Encode(ViewData("ControlNumber")) %>.</p>
     <% End If %>
-    <% Dim fields = Sub() %>
+    <% ' dates: the dates are refused empty (the duplicate check converts them).
+       Dim fields = Sub(dates As Boolean) %>
         <label>Provider ID <input type="text" name="ProviderID" value="<%= Html.AttributeEncode(ViewData("ProviderID")) %>" /></label>
         <span class="provider-name" data-fill="<%= Url.Action("PopulateProviderName") %>" data-get data-on="ProviderID" data-key="name"></span>
         <label>Child ID <input type="text" name="ChildID" /></label>
         <span class="child-name" data-fill="<%= Url.Action("PopulateChildName") %>" data-get data-on="ChildID" data-key="name"></span>
-        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
-        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>"<%= If(dates, " data-required=""data-required""", "") %> /></label>
+        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>"<%= If(dates, " data-required=""data-required""", "") %> /></label>
     <% End Sub
        ' The child's division is checked before a calculation or a submission for a child.
        Dim division = "[{""url"":""" & Url.Action("ValidateDivision") & """,""get"":true,""when"":""ChildID"",""message"":""You do not have rights to this child's division.""}]" %>
-    <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>" data-checks="<%= Html.AttributeEncode(division) %>"><% fields() %><input type="submit" value="Calculate" /></form>
-    <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields() %><input type="submit" value="Show payments" /></form>
-    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields() %><input type="submit" value="Check for duplicates" /></form>
+    <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>" data-checks="<%= Html.AttributeEncode(division) %>"><% fields(False) %><input type="submit" value="Calculate" /></form>
+    <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields(False) %><input type="submit" value="Show payments" /></form>
+    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(True) %><input type="submit" value="Check for duplicates" /></form>
     <form method="post" action="<%= Url.Action("SubmitPayments") %>" data-checks="<%= Html.AttributeEncode(division) %>">
-        <% fields() %>
+        <% fields(False) %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <input type="submit" value="Submit" />
     </form>

@@ -5,6 +5,7 @@
     <p class="notice">Submitted under control number <%= Html.Encode(ViewData("ControlNumber")) %>.</p>
     <% End If %>
     <% ' The provider view (1) reads the duplicate check's and the submission's provider as ProviderID_filter; the date rules name StartDate_filter and StopDate_filter.
+       ' A provider's name ending in "!" is one that the form's action cannot take empty (data-required).
        Dim filter = If(ViewData("View") = 1, "ProviderID_filter", "ProviderID")
        Dim fields = Sub(provider As String) %>
         <input type="hidden" name="View" value="<%= ViewData("View") %>" />
@@ -12,7 +13,7 @@
            Dim sheet = Function(key As String) String.Format("data-fill=""{0}"" data-get data-on=""attendanceSheetID"" data-key=""{1}""", Url.Action("SetAttendanceSheetID"), key) %>
         <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" <%= sheet("childID") %> /></label>
         <span class="child-name" data-fill="<%= Url.Action("PopulateChildName") %>" data-on="ChildID StartDate StopDate" data-key="name"></span>
-        <label>Provider ID <input type="text" name="<%= provider %>" <%= sheet("providerID") %> /></label>
+        <label>Provider ID <input type="text" name="<%= provider.TrimEnd("!"c) %>" <%= sheet("providerID") %><%= If(provider.EndsWith("!"), " data-required=""data-required""", "") %> /></label>
         <label>Child's providers <select data-fill="<%= Url.Action("PopulateProviderList") %>" data-on="ChildID StartDate StopDate"></select></label>
         <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" <%= sheet("startDate") %> /></label>
         <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" <%= sheet("stopDate") %> /></label>
@@ -27,7 +28,7 @@
     <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
     <% End If %>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
-        <% fields("ProviderID") %>
+        <% fields("ProviderID!") %>
         Absences <span class="absences" data-fill="<%= Url.Action("PopulateAbsCount") %>" data-on="ChildID StartDate StopDate"></span>
         <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option><option value="3">Recorded attendance</option></select></label>
         <input type="submit" value="Calculate" />
@@ -38,7 +39,7 @@
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
            New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The child's program group does not allow a payment for this month yet."}} %>
     <form method="post" action="<%= Url.Action("SubmitPayment", New With {.PPEntryView = ViewData("View")}) %>" data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
-        <% fields(filter) %>
+        <% fields(filter & "!") %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <label>Notes <input type="text" name="Notes" /></label>
         <input type="submit" value="Submit" />

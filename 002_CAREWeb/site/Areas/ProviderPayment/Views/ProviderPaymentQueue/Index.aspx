@@ -10,7 +10,7 @@
     <form data-call method="get" action="<%= Url.Action("ApplyFilterOption") %>"><input type="submit" value="Filter option" /></form>
     <% Dim criteria = Sub(withVoucherDate As Boolean) %>
         <p>
-            <label>Division <input type="text" name="divisionID" value="0" /></label>
+            <label>Division <input type="text" name="divisionID" value="0" data-required="data-required" /></label>
             <label>Control number from <input type="text" name="controlNumberFrom" /></label>
             <label>to <input type="text" name="controlNumberTo" /></label>
             <label>Month <input type="text" name="month" /></label>
