@@ -27,10 +27,11 @@ Public Class PaymentScreenTests
         Dim check = Text.RegularExpressions.Regex.Match(page, "CheckDuplicatePayment"">.*?</form>", Text.RegularExpressions.RegexOptions.Singleline).Value
         Assert.Contains("name=""ProviderID_filter""", check)
         Assert.Contains("id=""StartDate_filter""", check)
-        ' Calculate (which hands the provider on as an Integer) and Submit (which queued the lines at any provider) refuse it empty.
+        ' Calculate (which hands the provider on as an Integer), Submit (which queued the lines at any provider), its duplicate check,
+        ' Attendance, the listing and the RMR compare (which take it as an Integer) refuse it empty.
         Assert.Matches("(?s)CalculatePayment"">(?:(?!</form>).)*name=""ProviderID"" [^>]*data-required", page)
         Assert.Matches("(?s)SubmitPayment[^>]*>(?:(?!</form>).)*name=""ProviderID_filter"" [^>]*data-required", page)
-        Assert.Equal(2, CountOf(page, "data-required=""data-required"""))
+        Assert.Equal(6, CountOf(page, "data-required=""data-required"""))
         Dim dates = "startDate=10/1/2026&stopDate=10/31/2026"
         Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
         Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))

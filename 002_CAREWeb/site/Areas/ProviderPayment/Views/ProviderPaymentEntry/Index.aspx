@@ -22,8 +22,8 @@
         <label>Attendance sheet <input type="text" name="attendanceSheetID" /></label><input type="submit" value="Show payments" /></form>
     <form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% fields("ProviderID") %><input type="submit" value="Payment alerts" /></form>
     <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
-    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
-    <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID") %><input type="submit" value="Attendance listing" /></form>
+    <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID!") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
+    <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID!") %><input type="submit" value="Attendance listing" /></form>
     <% If ViewData("PPEntryWaivedDelinquentFeeRights") IsNot Nothing AndAlso ViewData("PPEntryWaivedDelinquentFeeRights").CanView Then %>
     <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
     <% End If %>
@@ -34,7 +34,7 @@
         <input type="submit" value="Calculate" />
     </form>
     <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
-    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter) %><input type="submit" value="Check for duplicates" /></form>
+    <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter & "!") %><input type="submit" value="Check for duplicates" /></form>
     <% ' Before a submission: the queue is not being posted, and the child's program group allows a payment for the month.
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
            New With {.url = Url.Action("ValidateFuturePayment"), .[get] = True, .flag = "result", .[with] = New Dictionary(Of String, String) From {{"providerID", filter}}, .message = "The child's program group does not allow a payment for this month yet."}} %>
@@ -46,7 +46,7 @@
     </form>
     <% ' The month's total against the monthly RMR (the option and both amounts filled in when the child, provider or dates change);
        ' where the total is over it, the month's RMR is recorded. %>
-    <form data-call method="get" action="<%= Url.Action("CompareTotalToRMR") %>"><% fields("ProviderID") %>
+    <form data-call method="get" action="<%= Url.Action("CompareTotalToRMR") %>"><% fields("ProviderID!") %>
         <label>RMR excess option <input type="text" name="intRMRExcess" value="0" readonly="readonly" data-fill="<%= Url.Action("RMRExcessOption") %>" data-get data-on="ChildID" data-key="option" /></label>
         <label>Total <input type="text" name="curTotal" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curTotalRegular" /></label>
         <label>Monthly RMR <input type="text" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curRMRRegular" /></label>
