@@ -1,7 +1,7 @@
 ' Stand-in for GrapeCity ActiveReports, written from the project's callers: the exports the report
 ' controllers call with a run report's document. PDF: each page with its text in Helvetica at its
-' place and its lines and shapes as plain strokes. Excel (.xlsx through EPPlus) and RTF: the same
-' text, row by row.
+' place and its lines and shapes as plain strokes, and what passes the paper's right edge on the
+' pages that follow it. Excel (.xlsx through EPPlus) and RTF: the same text, row by row.
 Imports System.Globalization
 Imports System.IO
 Imports System.Text
@@ -26,7 +26,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
                           offsets.Add(stream.Position - start)
                           write(offsets.Count & " 0 obj" & vbLf & body & vbLf & "endobj" & vbLf)
                       End Sub
-            Dim pages = document.Pages
+            Dim pages = PaperPages(document)
             write("%PDF-1.4" & vbLf)
             Dim kids = String.Join(" ", Enumerable.Range(0, pages.Count).Select(Function(i) (4 + 2 * i) & " 0 R"))
             obj("<< /Type /Catalog /Pages 2 0 R >>")
@@ -49,14 +49,46 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
             write(sb.ToString())
         End Sub
 
+        ' What passes a page's paper on the right prints on the pages that follow it, a paper's width at a time.
+        Private Shared Function PaperPages(document As SectionDocument) As List(Of DocPage)
+            Dim pages As New List(Of DocPage)
+            For Each p In document.Pages
+                Dim x As Single = 0
+                Do
+                    Dim part As New DocPage() With {.Width = p.Width, .Height = p.Height}
+                    Dim shift = x
+                    part.Items.AddRange(p.Items.Where(Function(i) Edge(i, True) > shift AndAlso Edge(i, False) < shift + p.Width).Select(Function(i) i.Moved(-shift, 0)))
+                    pages.Add(part)
+                    x += p.Width
+                Loop While p.Width > 0 AndAlso p.Items.Any(Function(i) Edge(i, True) > x)
+            Next
+            Return pages
+        End Function
+
+        ' The left or the right end of what an item draws.
+        Private Shared Function Edge(it As PageItem, right As Boolean) As Single
+            Select Case it.Kind
+                Case ItemKind.Text
+                    Dim x = TextLeft(it)
+                    Return If(right, x + ReportText.TextWidth(it.Text, it.FontSize), x)
+                Case ItemKind.Line
+                    Return If(right, Math.Max(it.X, it.X2), Math.Min(it.X, it.X2))
+            End Select
+            Return If(right, it.X + it.W, it.X)
+        End Function
+
+        Private Shared Function TextLeft(it As PageItem) As Single
+            Dim w = ReportText.TextWidth(it.Text, it.FontSize)
+            Return it.X + If(it.Align = 2, it.W - w, If(it.Align = 1, (it.W - w) / 2, 0))
+        End Function
+
         Private Shared Function PageContent(p As DocPage) As String
             Dim sb As New StringBuilder()
             Dim h = p.Height * 72
             For Each it In p.Items
                 Select Case it.Kind
                     Case ItemKind.Text
-                        Dim w = ReportText.TextWidth(it.Text, it.FontSize)
-                        Dim x = it.X + If(it.Align = 2, it.W - w, If(it.Align = 1, (it.W - w) / 2, 0))
+                        Dim x = TextLeft(it)
                         Dim baseline = h - (it.Y * 72 + it.FontSize)
                         sb.Append("BT /F1 " & N(it.FontSize) & " Tf " & N(x * 72) & " " & N(baseline) & " Td (" & Escape(it.Text) & ") Tj ET" & vbLf)
                     Case ItemKind.Line

@@ -241,20 +241,24 @@ Namespace GrapeCity.ActiveReports
                     Return Decimal.Parse(s.Substring(start, pos - start), CultureInfo.InvariantCulture)
                 ElseIf Char.IsLetter(c) OrElse c = "_"c Then
                     Dim start = pos
-                    While pos < s.Length AndAlso (Char.IsLetterOrDigit(s(pos)) OrElse s(pos) = "_"c)
+                    While pos < s.Length AndAlso (Char.IsLetterOrDigit(s(pos)) OrElse s(pos) = "_"c OrElse s(pos) = "."c)
                         pos += 1
                     End While
                     Dim name = s.Substring(start, pos - start)
                     If Peek() <> "("c Then Return lookup(name)
-                    ' nz(value, default): the default where value is null; isnull(value); iif(condition, then, else).
+                    ' nz(value, default): the default where value is null; isnull(value); iif(condition, then, else);
+                    ' Field.Method(...): the method of the field's value, as LastName.Trim().
                     pos += 1
-                    Dim args As New List(Of Object) From {Concat()}
+                    Dim args As New List(Of Object)
+                    If Peek() <> ")"c Then args.Add(Concat())
                     While Peek() = ","c
                         pos += 1
                         args.Add(Concat())
                     End While
                     Peek()
                     pos += 1
+                    Dim dot = name.LastIndexOf("."c)
+                    If dot > 0 Then Return CallByName(lookup(name.Substring(0, dot)), name.Substring(dot + 1), CallType.Method, args.ToArray())
                     Select Case name.ToLowerInvariant()
                         Case "nz"
                             Return If(args(0) Is Nothing OrElse TypeOf args(0) Is DBNull, If(args.Count > 1, args(1), ""), args(0))

@@ -317,6 +317,8 @@ Public Class ReportsCTests
                                               "FamilyID", Fam.ToString(), "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true"))
         Assert.Single(System.Text.RegularExpressions.Regex.Matches(file, "Fam" & T & ", Pat"))
         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(file, " - Kid" & T).Count)
+        ' Each child's line is ChildID - LastName.Trim(), FirstName.
+        Assert.Contains(" - Kid" & T & ", Lee", file)
     End Sub
     <Fact>
     Public Sub J164_TheExportFormExportsTheFamily()

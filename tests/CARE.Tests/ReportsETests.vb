@@ -287,6 +287,8 @@ Public Class ReportsETests
         Dim garnishments = Report("/Reports/VoucherReport/PrintGarnishmentReport", form)
         AssertPdf(garnishments, "Provider {T}/AP{T}|Second {T}/AP{T}|123.6000")
         Assert.DoesNotContain("(-123.6000)", garnishments)
+        ' The amount column lies past the 8.5 in paper (print width 10 in): it prints on a following page, within its 612 pt.
+        Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 0, 612)
     End Sub
 
     <Fact>
