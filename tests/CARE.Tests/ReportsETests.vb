@@ -300,6 +300,8 @@ Public Class ReportsETests
         Assert.DoesNotContain("(-123.6000)", garnishments)
         ' One provider garnished of the batch's two: the count printed before its label.
         Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(garnishments, "\(([^()]*)\) Tj[^(]*\(Provider Count:\)").Groups(1).Value)
+        ' The amount column lies past the 8.5 in paper (print width 10 in): it prints on a following page, within its 612 pt.
+        Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 0, 612)
     End Sub
 
     <Fact>
