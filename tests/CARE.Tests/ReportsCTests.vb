@@ -491,13 +491,28 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J156_Format7FooterShowsTheFamilysFigures()
-        ' A payment of 50 on March 15th, the family's last line: the footer shows February's 150, the 50 and March's 225.50.
+    Public Sub J156_EachFormatsFooterShowsTheFamilysFigures()
+        ' A payment of 50 on March 15th, the family's last line: each footer shows February's 150, the 50 and March's 225.50
+        ' (net of the payment 175.50, where the layout adds it to the prior charges) and the family's balance, 325.50.
         Sql("INSERT INTO ""tblARLedger"" (""LedgerID"", ""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
             "SELECT max(""LedgerID"") + 1, '2026-03-15', 1, min(""InvoiceID"") FILTER (WHERE ""FamilyID"" = " & Fam & "), '2026-03-15', " & Fam & ", -50, 2, 1, false FROM ""tblARLedger""")
-        Dim file = WithOption("FamilyFeeStatement", "7", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID_SubForm", "1",
-                              "FamilyID", Fam.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026"))
-        Assert.Contains("150.0000 Prior Charges: 50.0000 - Payments: 0 Adjustments: Comments: 225.5000 + Current Charges: 325.5000 Total Amount Due:", ReportsATests.Texts(file))
+        Dim footers As New Dictionary(Of String, String) From {
+            {"0", "150.0000 175.5000 Current Charges: 325.5000 Total Amount Due:"}, {"1", "150.0000 Current Charges: 175.5000 Total Amount Due: 325.5000"},
+            {"2", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000 Total Amount Due:"}, {"3", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"},
+            {"4", "100.0000 Prior charges/adjustments/payments Total Amount Due: 325.5000"}, {"5", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"},
+            {"6", "150.0000 175.5000 Current Charges: 325.5000"}, {"7", "150.0000 Prior Charges: 50.0000 - Payments: 0 Adjustments: Comments: 225.5000 + Current Charges: 325.5000"},
+            {"8", "100.0000 Prior charges/adjustments/payments 325.5000 Total Amount Due:"}, {"9", "150.0000 Past Due Amount: 175.5000 Current Charges: 325.5000"},
+            {"11", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"}, {"12", "175.5000 Current Charges: 325.5000 Total Amount Due:"},
+            {"13", "+ 225.5 Current Charges: 325.5 Total Amount Due:"},
+            {"15", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"}, {"16", "150 Prior Charges: - 50 Payments: 0 Adjustments: Comments: + 225.5000 Current Charges: 325.5 Total"},
+            {"18", "150.0000 Prior Charges: Current Charges: 175.5000 325.5000 Total Amount Due:"}, {"20", "- 50 Payments: 0 Adjustments: Comments: + 225.5000 Current Charges: 325.5 Total"},
+            {"23", "$100.00 Prior charges/adjustments/payments Total Amount Due: $325.50"}}
+        For Each layout In footers
+            Dim file = WithOption("FamilyFeeStatement", layout.Key, Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1",
+                "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3", "StartDate", "03/01/2026", "StopDate", "03/31/2026",
+                "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
+            Assert.True(ReportsATests.Texts(file).Contains(layout.Value), "format " & layout.Key & ": " & ReportsATests.Texts(file))
+        Next
     End Sub
 
     <Fact>

@@ -1080,11 +1080,11 @@ $$;
 
 -- A family's statement: the A/R ledger lines in the period (charges positive, payments and credits negative), each
 -- line's amount as its Balance (the report sums them as it goes), the first with the balance brought forward added
--- (PriorCharges, on the first line: the lines before StartDate); each line's charge (CurrentCharges, summed by the
--- report); the family's and agency's addresses. TerminatedStatus 1 all families, 2 the terminated
--- only, 0 those not terminated; BalanceType 1 families owing, 2 those in credit, else all; Void 1 the voided lines;
--- Paperless 1 or 0 the families that take paperless statements or not, 2 all. (The line's provider and child serve
--- the agencies' layouts below.)
+-- (PriorCharges, on the first line: the lines before StartDate); each line's amount net of credits (CurrentCharges,
+-- summed by the report; ZENLELIX adds the sum to the prior charges as the amount due); the family's and agency's
+-- addresses. TerminatedStatus 1 all families, 2 the terminated only, 0 those not terminated; BalanceType 1 families
+-- owing, 2 those in credit, else all; Void 1 the voided lines; Paperless 1 or 0 the families that take paperless
+-- statements or not, 2 all. (The line's provider and child serve the agencies' layouts below.)
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement"("criFamilyID" integer DEFAULT NULL, "criInvoiceID" integer DEFAULT NULL,
     "criDataSource" integer DEFAULT 0, "criBalanceType" integer DEFAULT 0, "criAgencyID" integer DEFAULT NULL,
     "criTransactionTypeID" integer DEFAULT 0, "criFamilyTerminatedStatus" integer DEFAULT 0, "criProgramID" integer DEFAULT 0,
@@ -1124,7 +1124,7 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, CASE WHEN l."Total" < 0 THEN -l."Total" ELSE 0 END,
            l."Total" + CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
            CASE WHEN row_number() OVER (PARTITION BY f."FamilyID" ORDER BY l.d, l."LedgerID") = 1 THEN f.prior ELSE 0 END,
-           CASE WHEN l."Total" > 0 THEN l."Total" ELSE 0 END, f."PaymentPlanDate",
+           l."Total", f."PaymentPlanDate",
            CASE WHEN f."PaymentPlanDate" IS NOT NULL THEN 'Payment plan from ' || to_char(f."PaymentPlanDate", 'MM/DD/YYYY') END,
            l."ProviderID", l."ChildID"
     FROM fam f
@@ -1671,12 +1671,12 @@ CREATE OR REPLACE FUNCTION "rptcFamilyFeeStatementRows"(fam integer, inv integer
     term integer, prog integer, spec integer, void integer, prov integer, limitprog boolean, ref text, div integer, s timestamp, e timestamp, paperless integer)
 RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
     WITH x AS (SELECT x.*, sum(x."Charges" - x."Credit") OVER (PARTITION BY x."FamilyID") + sum(x."PriorCharges") OVER (PARTITION BY x."FamilyID") due,
-                      sum(x."CurrentCharges") OVER (PARTITION BY x."FamilyID") cursum, sum(x."Credit") OVER (PARTITION BY x."FamilyID") paysum
+                      sum(x."Charges") OVER (PARTITION BY x."FamilyID") cursum, sum(x."Credit") OVER (PARTITION BY x."FamilyID") paysum
                FROM "srptFamilyFeeStatement"(fam, inv, src, baltype, agency, tt, term, prog, spec, void, prov, limitprog, ref, div, s, e, paperless) x)
     SELECT (jsonb_populate_record(NULL::"rptcFamilyFeeStatementRow", to_jsonb(x) || jsonb_build_object(
                'ProgramName', p."ProgramName", 'ProgramCode', p."ProgramCode", 'CostCenter', p."CostCenter", 'AccountCode', p."GLNumber",
-               'Division', d."Division", 'Spanish', coalesce(f."Spanish", false), 'Payments', x."Credit", 'Adjustments', 0, 'PaymentsSum', x.paysum,
-               'AdjustmentsSum', 0, 'Total', x."Charges" - x."Credit", 'Current', x."CurrentCharges", 'DetailType', 1, 'GroupCounter', 1,
+               'CurrentCharges', x."Charges", 'Division', d."Division", 'Spanish', coalesce(f."Spanish", false), 'Payments', x."Credit", 'Adjustments', 0, 'PaymentsSum', x.paysum,
+               'AdjustmentsSum', 0, 'Total', x."Charges" - x."Credit", 'Current', x."Charges", 'DetailType', 1, 'GroupCounter', 1,
                'PriorTotal', x."PriorCharges", 'PriorChargesAdjustments', x."PriorCharges", 'CurrentTotal', x.cursum, 'TotalCurrentCharges', x.cursum,
                'TotalPriorCharges', sum(x."PriorCharges") OVER (PARTITION BY x."FamilyID"), 'TotalAmount', x.due, 'FinalTotalDue', x.due,
                'OverallTotal', x.due, 'FeeTotal', x.due, 'CreditBalance', CASE WHEN x.due < 0 THEN -x.due ELSE 0 END,
@@ -1731,11 +1731,25 @@ BEGIN
             n, CASE n WHEN 'srptFamilyFeeStatement_ZenvoTra' THEN ', "criPreviousStatementDate" timestamp DEFAULT NULL'
                       WHEN 'srptFamilyFeeStatement_GARLAVIO' THEN ', "criLimitFamFeeTransactions" boolean DEFAULT false, "criLimitStartDate" timestamp DEFAULT NULL, '
                                                                  || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END,
-            -- These two layouts read the prior charges, payments, adjustments and current charges in the family footer, from
-            -- the family's last line: each line carries the family's.
-            CASE WHEN n IN ('srptFamilyFeeStatement_Beanstalk', 'srptFamilyFeeStatement_MimeNo')
+            -- The family footers. These layouts read the prior charges, payments, adjustments and current charges from the
+            -- family's last line (or the first of its page): each line carries the family's.
+            CASE WHEN n IN ('srptFamilyFeeStatement_Beanstalk', 'srptFamilyFeeStatement_MimeNo', 'srptFamilyFeeStatement_Placer',
+                            'srptFamilyFeeStatement_RCSD', 'srptFamilyFeeStatement_ValnoTia_RenroRio', 'srptFamilyFeeStatement_CFCS',
+                            'srptFamilyFeeStatement_GARNEVIA')
                  THEN '(jsonb_populate_record(r, jsonb_build_object(''PriorCharges'', r."TotalPriorCharges", ''CurrentCharges'', r."TotalCurrentCharges",
-                       ''Payments'', r."PaymentsSum", ''Adjustments'', r."AdjustmentsSum"))).*' ELSE '*' END);
+                       ''Payments'', r."PaymentsSum", ''Adjustments'', r."AdjustmentsSum"))).*'
+            -- These add the prior charges of the last line to the sum of the lines' current charges, net of credits.
+                 WHEN n IN ('srptFamilyFeeStatement_VelvoraCounty', 'srptFamilyFeeStatement_DorreRix', 'srptFamilyFeeStatement_RenroRio',
+                            'srptFamilyFeeStatement_DradeRen', 'srptFamilyFeeStatement_LordavelCounty')
+                 THEN '(jsonb_populate_record(r, jsonb_build_object(''PriorCharges'', r."TotalPriorCharges", ''CurrentCharges'', r."Total"))).*'
+            -- These add the sum of the prior charges to the sum of the current charges, net of credits.
+                 WHEN n IN ('srptFamilyFeeStatement_SelvaVex', 'srptFamilyFeeStatement_TaldaNix', 'srptFamilyFeeStatement_GARLAVIO')
+                 THEN '(jsonb_populate_record(r, jsonb_build_object(''CurrentCharges'', r."Total"))).*'
+            -- These list the payments (DetailType 1, closed by the prior charges less the payments) and the new charges
+            -- (DetailType 2, closed by their total), and add the two totals as the amount due.
+                 WHEN n IN ('srptFamilyFeeStatement_TALREVAN', 'srptFamilyFeeStatement_SELVITOR')
+                 THEN '(jsonb_populate_record(r, jsonb_build_object(''DetailType'', CASE WHEN r."Credit" > 0 THEN 1 ELSE 2 END,
+                       ''PriorTotal'', r."TotalPriorCharges" - r."PaymentsSum", ''CurrentTotal'', r."TotalCurrentCharges"))).*' ELSE '*' END);
     END LOOP;
 END
 $$;
