@@ -61,6 +61,8 @@ Partial Public Class FamilyFeeStatementReport_DrateFen
     ''' with no due date.
     ''' </summary>
     Private Sub FamilyIDFooter_Format(sender As Object, e As EventArgs) Handles FamilyIDFooter.Format
+        ' The total of the footer's own figures, as its designer text has it: FetchData, before the footer is bound, saw none.
+        Me.txtFinalTotalDue.Value = Me.txtFinalPriorCharges.Value - Me.txtPayments.Value + Me.txtAdjustments.Value + Me.txtFinalCurrentCharges.Value
         If Me.txtFinalTotalDue.Value = 0 Then
             Me.lblAmountDue.Value = "Total Amount Due:"
             Me.txtBalanceDueDate.Visible = False

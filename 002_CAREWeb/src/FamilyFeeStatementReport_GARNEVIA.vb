@@ -71,6 +71,8 @@ Partial Public Class FamilyFeeStatementReport_GARNEVIA
 
 
     Private Sub FamilyIDFooter_Format(sender As Object, e As EventArgs) Handles FamilyIDFooter.Format
+        ' The total of the footer's own figures, as its designer text has it: FetchData, before the footer is bound, saw none.
+        Me.txtFinalTotalDue.Value = Me.txtFinalPriorCharges.Value - Me.txtPayments.Value + Me.txtAdjustments.Value + Me.txtFinalCurrentCharges.Value
         ' With nothing owed (zero or a credit), the due date and its label are hidden.
         If Me.txtFinalTotalDue.Value = 0 Or Me.txtFinalTotalDue.Value < 0 Then
             Me.txtBalanceDueDate.Visible() = False

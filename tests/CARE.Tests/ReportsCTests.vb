@@ -503,7 +503,7 @@ Public Class ReportsCTests
             {"6", "150.0000 175.5000 Current Charges: 325.5000"}, {"7", "150.0000 Prior Charges: 50.0000 - Payments: 0 Adjustments: Comments: 225.5000 + Current Charges: 325.5000"},
             {"8", "100.0000 Prior charges/adjustments/payments 325.5000 Total Amount Due:"}, {"9", "150.0000 Past Due Amount: 175.5000 Current Charges: 325.5000"},
             {"11", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"}, {"12", "175.5000 Current Charges: 325.5000 Total Amount Due:"},
-            {"13", "+ 225.5 Current Charges: 325.5 Total Amount Due:"},
+            {"13", "+ 225.5 Current Charges: 325.5 Total Amount Due:"}, {"14", "325.5000 325.5000 Total Amount Due:"}, {"17", "325.5000 325.5000 Total Amount Due:"},
             {"15", "150.0000 Prior Charges: 175.5000 Current Charges: 325.5000"}, {"16", "150 Prior Charges: - 50 Payments: 0 Adjustments: Comments: + 225.5000 Current Charges: 325.5 Total"},
             {"18", "150.0000 Prior Charges: Current Charges: 175.5000 325.5000 Total Amount Due:"}, {"20", "- 50 Payments: 0 Adjustments: Comments: + 225.5000 Current Charges: 325.5 Total"},
             {"23", "$100.00 Prior charges/adjustments/payments Total Amount Due: $325.50"}}
