@@ -406,11 +406,17 @@ Public Class AttendanceFeeScreenTests
             Assert.Contains("name=""DueDate"" data-required=""data-required""", statement)
             Assert.Contains("(Pay at the desk)", PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025"))
             AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyFeeStatement'")
+            ' SELVITOR's procedure gives the tear-off comment and the remittance name saved on its page.
+            PageCalls.CallForm(Site, reopen(), "SaveReport", "tearOffComment", "Tear here", "remittanceName", "Fee office")
             statement = reopen()
             Assert.Contains("name=""StartDate"" data-required=""data-required""", statement)
-            Assert.Contains("(5/15/2025)", PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025"))
+            Dim selvitor = PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025")
+            For Each s In {"(5/15/2025)", "(Tear here)", "(Fee office)"}
+                Assert.Contains(s, selvitor)
+            Next
         Finally
             AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'FamilyFeeStatement'")
+            AttendanceFeeData.Execute("DELETE FROM ""tblFamilyFeeStatementSetting""")
         End Try
     End Sub
 

@@ -515,6 +515,11 @@ Public Class ReportsCTests
                 "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
             Assert.True(ReportsATests.Texts(file).Contains(layout.Value), "format " & layout.Key & ": " & ReportsATests.Texts(file))
         Next
+        ' ZenvoTra (19) after a previous statement of March 10th: April's statement lists the lines since (the payment, not March's fees).
+        Dim since = ReportsATests.Texts(WithOption("FamilyFeeStatement", "19", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport",
+            "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "StartDate", "04/01/2026", "StopDate", "04/30/2026", "DueDate", "04/15/2026",
+            "PreviousStatementDate", "03/10/2026")))
+        Assert.True(since.Contains("Invoice Date 4/1/2026") AndAlso since.Contains("03/15/2026") AndAlso Not since.Contains("Fee March"), since)
     End Sub
 
     <Fact>

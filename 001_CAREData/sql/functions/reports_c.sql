@@ -1644,8 +1644,9 @@ $$;
 
 -- The agencies' family fee statement layouts (J156, chosen by the option FamilyFeeStatement): each runs the standard
 -- statement's lines with what its layout binds besides (the line's program, provider and child; the family's
--- children, payments, adjustments and totals; the agency's addresses for the letterhead, footer and remittance
--- slip; the family's specialist and payment plan). One row type serves them all; db.sh drops the functions first.
+-- children, payments, adjustments and totals; the agency's addresses for the letterhead and footer; the texts saved
+-- for the statement, the agency's address for an unsaved remittance slip; the family's specialist and payment plan).
+-- One row type serves them all; db.sh drops the functions first.
 DROP TYPE IF EXISTS "rptcFamilyFeeStatementRow" CASCADE;
 CREATE TYPE "rptcFamilyFeeStatementRow" AS ("AgencyName" text, "AgencyAddress" text, "AgencyCityStZip" text, "AgencyPhone" text, "StatementStart"
     timestamp, "InvoiceID" integer, "InvoiceDateChar" text, "Description" text, "Charges" numeric, "Credit" numeric, "Balance" numeric, "FamilyID"
@@ -1691,9 +1692,12 @@ RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
                'footer_AgencyState', a."State", 'footer_AgencyZip', a."ZipCode", 'AgencyNameFooter', a."AgencyName", 'AgencyAddressFooter', a."Address1",
                'AgencyCityStZipFooter', x."AgencyCityStZip", 'CALNEREL_AgencyName', a."AgencyName", 'CALNEREL_AgencyAddress', a."Address1",
                'CALNEREL_AgencyCityStZip', x."AgencyCityStZip", 'CALNEREL_AgencyCity', a."City", 'CALNEREL_AgencyState', a."State",
-               'CALNEREL_AgencyZip', a."ZipCode", 'CALNEREL_AgencyPhone', a."Phone", 'RemittanceName', a."AgencyName", 'RemittanceAddress', a."Address1",
-               'RemittanceCity', a."City", 'RemittanceState', a."State", 'RemittanceZip', a."ZipCode", 'TearOffComments', '', 'RemittanceInstructions', '',
-               'RemarksSection', '', 'Comments', '', 'Comment', '', 'SpecialistPhone', sp."Phone", 'PrimarySpecialistName', x."SpecialistName",
+               'CALNEREL_AgencyZip', a."ZipCode", 'CALNEREL_AgencyPhone', a."Phone", 'RemittanceName', coalesce(t0."RemittanceName", a."AgencyName"),
+               'RemittanceAddress', coalesce(t0."RemittanceAddress", a."Address1"), 'RemittanceCity', coalesce(t0."RemittanceCity", a."City"),
+               'RemittanceState', coalesce(t0."RemittanceState", a."State"), 'RemittanceZip', coalesce(t0."RemittanceZip", a."ZipCode"),
+               'TearOffComments', coalesce(t0."TearOffComments", ''), 'RemittanceInstructions', coalesce(t0."RemittanceInstructions", ''),
+               'RemarksSection', coalesce(t0."RemarksSection", ''), 'Comments', coalesce(tn."RemittanceInstructions", ''), 'Comment', '',
+               'SpecialistPhone', sp."Phone", 'PrimarySpecialistName', x."SpecialistName",
                'PrimarySpecialistEmail', sp."Email", 'PrimarySpecialistPhoneNumber', sp."Phone",
                'PaymentPlan', coalesce(pp."TotalAmount", 0), 'PaymentPlanHeader', pp."Description",
                'PaymentPlanTotal', pp."TotalAmount", 'PaymentPlanRemainingBalance', pp."TotalAmount", 'PaymentPlanDueDate', pp."EffectiveDate"))).*
@@ -1708,6 +1712,11 @@ RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $$
                        WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
     LEFT JOIN LATERAL (SELECT q.* FROM "tblFamilyPaymentPlanQueue" q WHERE q."FamilyID" = f."FamilyID" AND NOT coalesce(q."Void", false)
                        ORDER BY q."EffectiveDate" DESC LIMIT 1) pp ON true
+    -- The texts that fee history's statement form saves (SaveReport_SELVITOR_QUAVIMEX): the remittance block, remarks and
+    -- tear-off comments under Format 0, each format's comment (RemittanceInstructions) under the format's own number.
+    LEFT JOIN "tblFamilyFeeStatementSetting" t0 ON t0."Format" = 0
+    LEFT JOIN "tblFamilyFeeStatementSetting" tn ON tn."Format"::text = (SELECT trim(o."OptionValue") FROM "tlkpOption" o
+                                                                       WHERE o."OptionName" = 'FamilyFeeStatement' LIMIT 1)
 $$;
 
 DO $$
@@ -1727,7 +1736,7 @@ BEGIN
             RETURNS SETOF "rptcFamilyFeeStatementRow" LANGUAGE sql STABLE AS $f$
             SELECT %s FROM "rptcFamilyFeeStatementRows"("criFamilyID", "criInvoiceID", "criDataSource", "criBalanceType", "criAgencyID", "criTransactionTypeID",
                 "criFamilyTerminatedStatus", "criProgramID", "criSpecialistID", "criVoid", "criProviderID", "criLimitToProgram", "criReferenceNum",
-                "criDivisionID", "criStartDate", "criStopDate", "criPaperless") r $f$',
+                "criDivisionID", %s, "criStopDate", "criPaperless") r $f$',
             n, CASE n WHEN 'srptFamilyFeeStatement_ZenvoTra' THEN ', "criPreviousStatementDate" timestamp DEFAULT NULL'
                       WHEN 'srptFamilyFeeStatement_GARLAVIO' THEN ', "criLimitFamFeeTransactions" boolean DEFAULT false, "criLimitStartDate" timestamp DEFAULT NULL, '
                                                                  || '"criLimitStopDate" timestamp DEFAULT NULL' ELSE '' END,
@@ -1749,7 +1758,13 @@ BEGIN
             -- (DetailType 2, closed by their total), and add the two totals as the amount due.
                  WHEN n IN ('srptFamilyFeeStatement_TALREVAN', 'srptFamilyFeeStatement_SELVITOR')
                  THEN '(jsonb_populate_record(r, jsonb_build_object(''DetailType'', CASE WHEN r."Credit" > 0 THEN 1 ELSE 2 END,
-                       ''PriorTotal'', r."TotalPriorCharges" - r."PaymentsSum", ''CurrentTotal'', r."TotalCurrentCharges"))).*' ELSE '*' END);
+                       ''PriorTotal'', r."TotalPriorCharges" - r."PaymentsSum", ''CurrentTotal'', r."TotalCurrentCharges"))).*'
+            -- ZenvoTra prints the start as the statement's invoice date; given the previous statement's date, it lists the
+            -- lines after it (those that statement did not show), the balance up to it brought forward.
+                 WHEN n = 'srptFamilyFeeStatement_ZenvoTra'
+                 THEN '(jsonb_populate_record(r, jsonb_build_object(''StatementStart'', "criStartDate", ''StartDate'', "criStartDate"))).*' ELSE '*' END,
+            CASE WHEN n = 'srptFamilyFeeStatement_ZenvoTra' THEN 'coalesce("criPreviousStatementDate" + interval ''1 day'', "criStartDate")'
+                 ELSE '"criStartDate"' END);
     END LOOP;
 END
 $$;
