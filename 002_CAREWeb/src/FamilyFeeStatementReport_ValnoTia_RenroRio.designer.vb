@@ -1884,7 +1884,7 @@ Partial Class FamilyFeeStatementReport_ValnoTia_RenroRio
         'txtCommentStub
         '
         Me.txtCommentStub.CanGrow = False
-        Me.txtCommentStub.DataField = "Comment"
+        Me.txtCommentStub.DataField = "Comments"
         Me.txtCommentStub.Height = 0.6145833!
         Me.txtCommentStub.Left = 0.0204332!
         Me.txtCommentStub.Name = "txtCommentStub"

@@ -403,6 +403,7 @@ Public Class AttendanceFeeScreenTests
             AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '17' WHERE ""OptionName"" = 'FamilyFeeStatement'")
             PageCalls.CallForm(Site, reopen(), "SaveReport", "remittanceInstructions", "Pay at the desk")
             statement = reopen()
+            Assert.Contains("name=""remittanceInstructions"" value=""Pay at the desk""", statement)
             Assert.Contains("name=""DueDate"" data-required=""data-required""", statement)
             Assert.Contains("(Pay at the desk)", PageCalls.CallForm(Site, statement, "FamilyFeeStatementReport", "FamilyID", d.FamilyID.ToString(), "DueDate", "05/15/2025"))
             AttendanceFeeData.Execute("UPDATE ""tlkpOption"" SET ""OptionValue"" = '8' WHERE ""OptionName"" = 'FamilyFeeStatement'")

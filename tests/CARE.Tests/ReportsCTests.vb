@@ -520,6 +520,9 @@ Public Class ReportsCTests
             "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "StartDate", "04/01/2026", "StopDate", "04/30/2026", "DueDate", "04/15/2026",
             "PreviousStatementDate", "03/10/2026")))
         Assert.True(since.Contains("Invoice Date 4/1/2026") AndAlso since.Contains("03/15/2026") AndAlso Not since.Contains("Fee March"), since)
+        ' ValnoTia_RenroRio (20): the slip prints the comments typed on the print form.
+        Assert.Contains("(Slip note)", WithOption("FamilyFeeStatement", "20", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport",
+            "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026", "Comments", "Slip note")))
     End Sub
 
     <Fact>

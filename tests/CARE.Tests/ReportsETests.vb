@@ -114,7 +114,7 @@ Public Class ReportsETests
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=5", "1234.5600|321.0900|1992.1800")>
     <InlineData("VoucherReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&SortBy=p,1&ReportFormat=4", "CN{T}|1234.5600|1992.1800")>
     <InlineData("VoucherReport/PrintGarnishmentReport", "DivisionID=1&ProviderID={Prov}", "Provider {T}/AP{T}|Payee {T}/AP{T}|20.2500|5/1/2026")>
-    <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|2345.6700|Provider {T}|Program {T}")>
+    <InlineData("SSAMonthlyChildCareReport/DisplayReport", "DivisionID=1&FamilyID={Fam}&ZipCodeTo=&ScheduleEffectiveDateFrom=2/1/2026&ScheduleEffectiveDateTo=2/28/2026&UseMainAddress=1", "{Fam} -  Fam{T}, Pat|{Kid} - Kid{T}, Kim|2345.6700|Provider {T}|Program {T}")>
     <InlineData("RosterReport/ExportReport", "ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1", "Provider {T}|Kid{T}, Kim")>
     <InlineData("StatusNoteReport/ExportDisplayReport", "ReportFormat=1&RedFlag=2&DivisionID=1&FamilyID={Fam}&StartDate=2/1/2026&StopDate=2/28/2026", "Pat Fam{T}|Moving E")>
     <InlineData("Stage1InvoicingReport/DisplayAuthorizationErrorsReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026", "Fam{T}, Pat|Kid{T}, Kim|Other{T}, Pat|P1{T}")>

@@ -8,7 +8,7 @@
         <label>Remarks <input name="remarksSection" value="<%= Html.AttributeEncode(ViewData("SELVITORRemarksSection")) %>" /></label>
         <label>Tear-off comments <input name="tearOffComment" value="<%= Html.AttributeEncode(ViewData("SELVITORTearOffComments")) %>" /></label>
         <label>Comment <input name="Comment" value="<%= Html.AttributeEncode(ViewData("RemittanceInstruction")) %>" /></label>
-        <label>Remittance instructions <input name="remittanceInstructions" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceInstructions")) %>" /></label>
+        <label>Remittance instructions <input name="remittanceInstructions" value="<%= Html.AttributeEncode(If(ViewData("Format") & "" = CInt(FamilyFeeStatementReportFormat.GARNEVIA) & "", ViewData("RemittanceInstruction"), ViewData("SELVITORRemittanceInstructions"))) %>" /></label>
         <label>Remit to <input name="remittanceName" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceName")) %>" /></label>
         <label>Address <input name="remittanceAddress" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceAddress")) %>" /></label>
         <label>City <input name="remittanceCity" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceCity")) %>" /></label>
