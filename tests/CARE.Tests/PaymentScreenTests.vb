@@ -28,10 +28,11 @@ Public Class PaymentScreenTests
         Assert.Contains("name=""ProviderID_filter""", check)
         Assert.Contains("id=""StartDate_filter""", check)
         ' Calculate (which hands the provider on as an Integer), Submit (which queued the lines at any provider), its duplicate check,
-        ' Attendance, the listing and the RMR compare (which take it as an Integer) refuse it empty.
+        ' Attendance, the listing and the RMR compare (which take it as an Integer) refuse it empty; so do child absences and the waived fee
+        ' their child (and the absence count its dates), and a new line its dates.
         Assert.Matches("(?s)CalculatePayment"">(?:(?!</form>).)*name=""ProviderID"" [^>]*data-required", page)
         Assert.Matches("(?s)SubmitPayment[^>]*>(?:(?!</form>).)*name=""ProviderID_filter"" [^>]*data-required", page)
-        Assert.Equal(6, CountOf(page, "data-required=""data-required"""))
+        Assert.Equal(12, CountOf(page, "data-required=""data-required"""))
         Dim dates = "startDate=10/1/2026&stopDate=10/31/2026"
         Dim attendance = Site.GetPage(Area & $"ProviderPaymentEntry/Attendance?childID={c.Child}&providerID={c.Provider}&{dates}&setDefault=false")
         Assert.Equal(3, CountOf(attendance, "class=""attendance-row"""))
@@ -87,6 +88,15 @@ Public Class PaymentScreenTests
             SelectMany(Function(m) {m.Groups(1).Value, Net.WebUtility.HtmlDecode(m.Groups(2).Value)}).ToArray()
         Site.Post(Area & "ProviderPaymentEntry/CreateWaivedDelinquentFee", fields)
         Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentWaivedDelinquentFee"" WHERE ""ChildID"" = {c.Child} AND ""ProviderID"" = {c.Provider}")))
+    End Sub
+
+    ''' <summary>J088: the child absences page, opened from the entry page, posts for the child's absence days in the period.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntryChildAbsencesCountsTheAbsenceDays()
+        Dim c = PaymentCase.Create()
+        PaymentCase.Scalar($"INSERT INTO ""tblChildAbsence"" (""ChildID"", ""AbsenceStartDate"", ""AbsenceStopDate"") VALUES ({c.Child}, '2026-10-05', '2026-10-07')")
+        Dim absences = PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=0"), "/ChildAbsences", "ChildID", c.Child, "StartDate", "10/1/2026", "StopDate", "10/31/2026")
+        Assert.Contains("""count"":3", PageCalls.CallForm(Site, absences, "GetChildAbsenceCount"))
     End Sub
 
     ''' <summary>J088: a new payment line opens in place (a fragment) with its rules, and its save is checked against the RMR.</summary>
@@ -153,9 +163,9 @@ Public Class PaymentScreenTests
         Dim page = Site.GetPage(Area & "FixedPaymentEntry")
         Assert.Contains("""Kind"":""ValidateDate"",""Field"":""StartDate_filter""", page)
         Assert.Contains("name=""StartDate"" id=""StartDate_filter""", page)
-        ' The duplicate check converts the dates: its form refuses them empty (their rules' messages), and runs with them.
+        ' The duplicate check and the submission convert the dates: their forms refuse them empty (their rules' messages); the check runs with them.
         Assert.Matches("(?s)CheckDuplicatePayment"">(?:(?!</form>).)*id=""StartDate_filter"" [^>]*data-required(?:(?!</form>).)*id=""StopDate_filter"" [^>]*data-required", page)
-        Assert.Equal(2, CountOf(page, "data-required=""data-required"""))
+        Assert.Equal(4, CountOf(page, "data-required=""data-required"""))
         Assert.Contains("""duplicatePymnt"":0", PageCalls.CallForm(Site, page, "CheckDuplicatePayment", "ProviderID", c.Provider, "ChildID", c.Child))
         Dim division = Attribute(Attribute(page, "CalculatePayment"" data-checks=""([^""]*)"""), """url"":""([^""]*)""")
         Assert.Contains("""isValid"":true", Site.GetPage(division & "?childID=" & c.Child))
@@ -166,10 +176,13 @@ Public Class PaymentScreenTests
     Public Sub QueueIsLockedOneItemHeldAndTheRestPostedToAVoucher()
         Dim c = PaymentCase.Create()
         c.Queue()
-        Site.Post(Area & "ProviderPaymentQueue/AddPPQLock")
+        ' The page offers Lock while the queue is unlocked, and then Unlock only.
+        PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentQueue"), "AddPPQLock")
         Try
             Dim queue = Site.GetPage(Area & "ProviderPaymentQueue")
             Assert.Contains("The queue is locked by", queue)
+            Assert.Contains("DeletePPQLock", queue)
+            Assert.DoesNotContain("AddPPQLock", queue)
             ' Review lists the queue within the screen (its script calls ShowDetail), not on a page of its own.
             Assert.Contains("<form data-call method=""get"" action=""/ProviderPayment/ProviderPaymentQueue/ShowDetail"">", queue)
             Dim criteria = $"divisionID=0&childID={c.Child}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"

@@ -253,6 +253,8 @@ Public Class ReportsCTests
         ' The family is on cash aid: categorically free.
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
+        ' The Extended format's form (its layout parses the month) refuses Year and Month empty; the Standard's does not.
+        Assert.Matches("^(?s)(?:(?!data-required).)*name=""Year"" data-required(?:(?!</form>).)*name=""Month"" data-required(?:(?!</form>).)*<option value=""2"">Extended", Site.GetPage("/Reports/FoodProgramEligibilityReport"))
         ' Year and Month empty, as the page comes: no month range.
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "", "Month", "", "AgencyOwnedCenter", "1",
                          "SortBy", "1", "ReportFormat", "1"), "Kim Kid" & T)

@@ -395,6 +395,8 @@ Public Class ReportsETests
         ' The division's header is opened from the report's page and saved with its form.
         Dim header = CallForm(Site, Site.GetPage("/Reports/SubsidizedProviderReport"), "ModifyHeader", "id", "1")
         Assert.Contains("value=""V" & T & """", CallForm(Site, header, "SaveHeader", "VendorNumber", "V" & T))
+        ' The export (which converts the division) refuses it empty.
+        Assert.Matches("(?s)/Export""[^>]*>\s*<p><label for=""DivisionID"">DivisionID</label>\s*<input [^>]*data-required", Site.GetPage("/Reports/SubsidizedProviderReport"))
         Dim text = Report("/Reports/SubsidizedProviderReport/Export", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1&Export=1")
         Assert.Contains(Fill("{Prov}" & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & vbTab & "PROVIDER {T}").ToUpper(), text)
         Assert.Contains(Fill(vbTab & "032026" & vbTab & "P{T}" & vbTab).ToUpper(), text)

@@ -4,7 +4,7 @@
     <% If ViewData("ControlNumber") IsNot Nothing AndAlso ViewData("RequiredFieldsEntered") = True Then %>
     <p class="notice">Submitted under control number <%= Html.Encode(ViewData("ControlNumber")) %>.</p>
     <% End If %>
-    <% ' dates: the dates are refused empty (the duplicate check converts them).
+    <% ' dates: the dates are refused empty (the duplicate check and the submission convert them).
        Dim fields = Sub(dates As Boolean) %>
         <label>Provider ID <input type="text" name="ProviderID" value="<%= Html.AttributeEncode(ViewData("ProviderID")) %>" /></label>
         <span class="provider-name" data-fill="<%= Url.Action("PopulateProviderName") %>" data-get data-on="ProviderID" data-key="name"></span>
@@ -19,7 +19,7 @@
     <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields(False) %><input type="submit" value="Show payments" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(True) %><input type="submit" value="Check for duplicates" /></form>
     <form method="post" action="<%= Url.Action("SubmitPayments") %>" data-checks="<%= Html.AttributeEncode(division) %>">
-        <% fields(False) %>
+        <% fields(True) %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <input type="submit" value="Submit" />
     </form>

@@ -5,27 +5,29 @@
     <p class="notice">Submitted under control number <%= Html.Encode(ViewData("ControlNumber")) %>.</p>
     <% End If %>
     <% ' The provider view (1) reads the duplicate check's and the submission's provider as ProviderID_filter; the date rules name StartDate_filter and StopDate_filter.
-       ' A provider's name ending in "!" is one that the form's action cannot take empty (data-required).
+       ' The provider's name, then the other fields that the form's action cannot take empty; a name ending in "!" is one so (data-required).
        Dim filter = If(ViewData("View") = 1, "ProviderID_filter", "ProviderID")
        Dim fields = Sub(provider As String) %>
+        <% Dim need = Function(f As String) If(provider.Split(" "c).Contains(f & "!"), " data-required=""data-required""", "")
+           Dim pv = provider.Split(" "c)(0).TrimEnd("!"c) %>
         <input type="hidden" name="View" value="<%= ViewData("View") %>" />
         <% ' Where the form has an attendance sheet's number, the sheet fills in its child, provider and dates.
            Dim sheet = Function(key As String) String.Format("data-fill=""{0}"" data-get data-on=""attendanceSheetID"" data-key=""{1}""", Url.Action("SetAttendanceSheetID"), key) %>
-        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" <%= sheet("childID") %> /></label>
+        <label>Child ID <input type="text" name="ChildID" value="<%= Html.AttributeEncode(ViewData("ChildID")) %>" <%= sheet("childID") %><%= need("ChildID") %> /></label>
         <span class="child-name" data-fill="<%= Url.Action("PopulateChildName") %>" data-on="ChildID StartDate StopDate" data-key="name"></span>
-        <label>Provider ID <input type="text" name="<%= provider.TrimEnd("!"c) %>" <%= sheet("providerID") %><%= If(provider.EndsWith("!"), " data-required=""data-required""", "") %> /></label>
+        <label>Provider ID <input type="text" name="<%= pv %>" <%= sheet("providerID") %><%= need(pv) %> /></label>
         <label>Child's providers <select data-fill="<%= Url.Action("PopulateProviderList") %>" data-on="ChildID StartDate StopDate"></select></label>
-        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" <%= sheet("startDate") %> /></label>
-        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" <%= sheet("stopDate") %> /></label>
+        <label>Start date <input type="text" name="StartDate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" <%= sheet("startDate") %><%= need("StartDate") %> /></label>
+        <label>Stop date <input type="text" name="StopDate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" <%= sheet("stopDate") %><%= need("StopDate") %> /></label>
     <% End Sub %>
     <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields("ProviderID") %>
         <label>Attendance sheet <input type="text" name="attendanceSheetID" /></label><input type="submit" value="Show payments" /></form>
     <form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% fields("ProviderID") %><input type="submit" value="Payment alerts" /></form>
-    <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID") %><input type="submit" value="Child absences" /></form>
+    <form method="get" action="<%= Url.Action("ChildAbsences") %>"><% fields("ProviderID ChildID! StartDate! StopDate!") %><input type="submit" value="Child absences" /></form>
     <form method="get" action="<%= Url.Action("Attendance") %>"><% fields("ProviderID!") %><label><input type="checkbox" name="setDefault" value="true" /> From the schedule</label><input type="hidden" name="setDefault" value="false" /><input type="submit" value="Attendance" /></form>
     <form data-call method="get" action="<%= Url.Action("AttendanceListing") %>"><% fields("ProviderID!") %><input type="submit" value="Attendance listing" /></form>
     <% If ViewData("PPEntryWaivedDelinquentFeeRights") IsNot Nothing AndAlso ViewData("PPEntryWaivedDelinquentFeeRights").CanView Then %>
-    <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID") %><input type="submit" value="Waived delinquent fee" /></form>
+    <form method="get" action="<%= Url.Action("WaivedDelinquentFee") %>"><% fields("ProviderID ChildID!") %><input type="submit" value="Waived delinquent fee" /></form>
     <% End If %>
     <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>">
         <% fields("ProviderID!") %>
@@ -33,7 +35,7 @@
         <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option><option value="3">Recorded attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
-    <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID") %><input type="submit" value="New payment line" /></form>
+    <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID StartDate! StopDate!") %><input type="submit" value="New payment line" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter & "!") %><input type="submit" value="Check for duplicates" /></form>
     <% ' Before a submission: the queue is not being posted, and the child's program group allows a payment for the month.
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
@@ -57,9 +59,9 @@
     <% If ViewData("View") = 2 Then %>
     <h3>Several children</h3>
     <% Dim list = Sub() %>
-        <label>Division <input type="text" name="DivisionID" value="0" /></label>
-        <label>Start date <input type="text" name="Startdate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" /></label>
-        <label>Stop date <input type="text" name="Stopdate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" /></label>
+        <label>Division <input type="text" name="DivisionID" value="0" data-required="data-required" /></label>
+        <label>Start date <input type="text" name="Startdate" id="StartDate_filter" value="<%= CDate(ViewData("StartDate")).ToShortDateString() %>" data-required="data-required" /></label>
+        <label>Stop date <input type="text" name="Stopdate" id="StopDate_filter" value="<%= CDate(ViewData("StopDate")).ToShortDateString() %>" data-required="data-required" /></label>
         <label>Provider <input type="text" name="ProviderID" /></label> <label>Provider AP ID <input type="text" name="ProviderAPID" /></label>
         <label>Program <input type="text" name="ProgramID" /></label> <label>Specialist <input type="text" name="SpecialistID" /></label>
         <input type="hidden" name="IncludeAttendance" value="0" />

@@ -1,11 +1,17 @@
 <%@ Page Title="Provider Payment Queue" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Provider Payment Queue</h2>
+    <% ' Lock while the queue is unlocked, Unlock while the user's own lock holds it, where the lock rights allow (another's lock: Clear Payment Queue Locks);
+       ' in a table, which care.js reads again after either, so the page then offers the other.
+       Dim lockRights = ViewData("PPQLockSecurity") %>
+    <table><tr><td>
     <% If ViewData("QueueLocked") = 1 Then %>
     <p>The queue is locked by <%= Html.Encode(ViewData("WhoLocked")) %>.</p>
-    <% End If %>
+    <% If ViewData("QueueLockedAndNotCurrUser") = 0 AndAlso lockRights.CanEdit Then %><form data-call method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form><% End If %>
+    <% ElseIf lockRights.CanEdit Then %>
     <form data-call method="post" action="<%= Url.Action("AddPPQLock") %>"><input type="submit" value="Lock queue" /></form>
-    <form data-call method="post" action="<%= Url.Action("DeletePPQLock") %>"><input type="submit" value="Unlock queue" /></form>
+    <% End If %>
+    </td></tr></table>
     <form data-call method="post" action="<%= Url.Action("ReleaseLockPayment") %>"><input type="submit" value="Release the payment lock" /></form>
     <form data-call method="get" action="<%= Url.Action("ApplyFilterOption") %>"><input type="submit" value="Filter option" /></form>
     <% Dim criteria = Sub(withVoucherDate As Boolean) %>
