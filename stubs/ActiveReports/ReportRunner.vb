@@ -60,6 +60,12 @@ Namespace GrapeCity.ActiveReports
                 End Select
                 Return Sum
             End Function
+
+            Public Function Copy() As Summary
+                Dim s As New Summary() With {.Sum = Sum, .Count = Count, .MinV = MinV, .MaxV = MaxV}
+                s.Distinct.UnionWith(Distinct)
+                Return s
+            End Function
         End Class
 
         Private ReadOnly R As SectionReport
@@ -72,6 +78,11 @@ Namespace GrapeCity.ActiveReports
         Private ReadOnly Headers As New List(Of GroupHeader)()
         Private ReadOnly Footers As New List(Of GroupFooter)()
         Private ReadOnly Summaries As New Dictionary(Of TextBox, Summary)()
+        ' Group header summaries over their whole group, and the records read ahead for them (field values).
+        Private ReadOnly HeaderTotals As New Dictionary(Of TextBox, Object)()
+        Private ReadOnly Ahead As New List(Of Object())()
+        Private Records As DataTable
+        Private RecordIndex, Fetched As Integer
         Private ActiveGroups As Integer()
         Private ReadOnly GroupPages As New Dictionary(Of Integer, Integer())()
         Private NextGroupId As Integer
@@ -133,25 +144,18 @@ Namespace GrapeCity.ActiveReports
 
             R.OnDataInitialize()
 
-            Dim rowIndex = 0, rows = 0
+            Records = table
+            Dim rows = 0
             Dim prevKeys As String() = Nothing
             Dim prevValues As Object() = Nothing
             Do
                 If R.Cancelled Then Exit Do
-                Dim e As New SectionReport.FetchEventArgs()
-                If table IsNot Nothing Then
-                    If rowIndex >= table.Rows.Count Then Exit Do
-                    Dim row = table.Rows(rowIndex)
-                    rowIndex += 1
-                    For Each col As DataColumn In table.Columns
-                        R.Fields(col.ColumnName).Value = row(col)
-                    Next
-                Else
-                    ' Unbound: one record, more while FetchData clears EOF.
-                    e.EOF = rows > 0
+                If Ahead.Count > 0 Then
+                    SetFieldValues(Ahead(0))
+                    Ahead.RemoveAt(0)
+                ElseIf Not Fetch() Then
+                    Exit Do
                 End If
-                R.OnFetchData(e)
-                If e.EOF OrElse R.Cancelled Then Exit Do
                 rows += 1
                 StartReport()
 
@@ -179,12 +183,10 @@ Namespace GrapeCity.ActiveReports
                     StartGroup(lv)
                 Next
                 For Each kv In Summaries
-                    Dim src = Source(kv.Key)
-                    If src Is Nothing OrElse Kind(kv.Key) = SummaryType.PageCount Then Continue For
-                    Dim v = Eval(src)
-                    kv.Value.Add(v, If(String.IsNullOrEmpty(kv.Key.DistinctField), v, Eval(kv.Key.DistinctField)))
+                    AddRecord(kv.Key, kv.Value)
                 Next
                 For lv = level To Headers.Count - 1
+                    SumAhead(lv, keys)
                     Place(Render(Headers(lv)), Headers(lv))
                 Next
                 Place(Render(DT), DT)
@@ -210,6 +212,61 @@ Namespace GrapeCity.ActiveReports
             ContentHeight = Y
             ResolvePageNumbers()
             R.OnReportEnd()
+        End Sub
+
+        ' The source's next record into the fields, and FetchData; False at its end.
+        Private Function Fetch() As Boolean
+            Dim e As New SectionReport.FetchEventArgs()
+            If Records IsNot Nothing Then
+                If RecordIndex >= Records.Rows.Count Then Return False
+                Dim row = Records.Rows(RecordIndex)
+                RecordIndex += 1
+                For Each col As DataColumn In Records.Columns
+                    R.Fields(col.ColumnName).Value = row(col)
+                Next
+            Else
+                ' Unbound: one record, more while FetchData clears EOF.
+                e.EOF = Fetched > 0
+            End If
+            R.OnFetchData(e)
+            If e.EOF OrElse R.Cancelled Then Return False
+            Fetched += 1
+            Return True
+        End Function
+
+        Private Sub AddRecord(tb As TextBox, s As Summary)
+            Dim src = Source(tb)
+            If src Is Nothing OrElse Kind(tb) = SummaryType.PageCount Then Return
+            Dim v = Eval(src)
+            s.Add(v, If(String.IsNullOrEmpty(tb.DistinctField), v, Eval(tb.DistinctField)))
+        End Sub
+
+        ' A sub-total or grand total in a group header shows its whole group (the report for a grand total), as the
+        ' engine works it out ahead: the records up to the group's end are read ahead (FetchData once each) and kept
+        ' for their turn.
+        Private Sub SumAhead(level As Integer, keys As String())
+            For Each c As ARControl In Headers(level).Controls
+                Dim tb = TryCast(c, TextBox)
+                If tb Is Nothing OrElse Not Summaries.ContainsKey(tb) OrElse tb.SummaryRunning <> SummaryRunning.None OrElse
+                   (Kind(tb) <> SummaryType.SubTotal AndAlso Kind(tb) <> SummaryType.GrandTotal) Then Continue For
+                Dim g = Headers.FindIndex(Function(h) String.Equals(h.Name, tb.SummaryGroup, StringComparison.OrdinalIgnoreCase))
+                If g < 0 Then g = level
+                If Kind(tb) = SummaryType.GrandTotal Then g = -1
+                Dim s = Summaries(tb).Copy()
+                Dim current = FieldValues()
+                For i = 0 To Integer.MaxValue
+                    If i = Ahead.Count Then
+                        If R.Cancelled OrElse Not Fetch() Then Exit For
+                        Ahead.Add(FieldValues())
+                    End If
+                    SetFieldValues(Ahead(i))
+                    Dim k = GroupKeys()
+                    If Enumerable.Range(0, g + 1).Any(Function(j) k(j) <> keys(j)) Then Exit For
+                    AddRecord(tb, s)
+                Next
+                SetFieldValues(current)
+                HeaderTotals(tb) = s.Result(tb.SummaryFunc)
+            Next
         End Sub
 
         Private Function SourceTable() As DataTable
@@ -423,7 +480,7 @@ Namespace GrapeCity.ActiveReports
                 Next
                 bottom = Math.Max(bottom, c.Top + c.Height + dy + t.Item3)
             Next
-            If s.CanGrow Then band.Height = Math.Max(band.Height, bottom)
+            If s.CanGrow OrElse Not s.HeightSet Then band.Height = Math.Max(band.Height, bottom)
             If s.CanShrink Then band.Height = Math.Min(band.Height, bottom)
             Return band
         End Function
@@ -435,7 +492,7 @@ Namespace GrapeCity.ActiveReports
                     tb.Bind(Doc.Pages.Count)
                 ElseIf tb.SummaryType <> SummaryType.None Then
                     If Not Summaries.ContainsKey(tb) Then Summaries(tb) = New Summary()
-                    tb.Bind(Summaries(tb).Result(tb.SummaryFunc))
+                    tb.Bind(If(HeaderTotals.ContainsKey(tb), HeaderTotals(tb), Summaries(tb).Result(tb.SummaryFunc)))
                 ElseIf Source(tb) IsNot Nothing Then
                     ' A designer's text expression that gives nothing (an aggregate it can't work out) leaves the value that code set.
                     Dim v = Eval(Source(tb))

@@ -408,11 +408,23 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property BackColor As Color
         Public Property CanGrow As Boolean = True
         Public Property CanShrink As Boolean
-        Public Property Height As Single
         Public Property KeepTogether As Boolean
         Public Property Name As String
         Public Property Tag As Object
         Public Property Visible As Boolean = True
+
+        ' Whether the layout gives the height: a section without one holds its controls (ReportRunner.Render).
+        Friend HeightSet As Boolean
+        Private _height As Single
+        Public Property Height As Single
+            Get
+                Return _height
+            End Get
+            Set(value As Single)
+                _height = value
+                HeightSet = True
+            End Set
+        End Property
 
         Public Event Format As EventHandler
         Public Event BeforePrint As EventHandler

@@ -261,6 +261,23 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J201_ChildAndRateLinesTotalTheirGroup()
+        ' A second queued line of the child at the same rate (120 for March 1-15): the summary's child line and the
+        ' detail summary's rate line, both in group headers, print the two lines' 420, neither line's own.
+        Sql($"INSERT INTO ""tblProviderPaymentQueue"" (""QueueSubmissionDate"", ""ControlNumber"", ""UserID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"",
+              ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""OnHold"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
+              SELECT ""QueueSubmissionDate"", 'R{T}', 1, ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"", '2026-03-01', '2026-03-15', ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
+                     60, 2, 120, false, false, false, false, false, false, false FROM ""tblProviderPaymentQueue"" WHERE ""ControlNumber"" = 'Q{T}'")
+        For Each layout In {"1", "2"}
+            Dim file = Report("/Reports/PreVoucherReport/DisplayReport", "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
+                              "&OnHold=2&SortBy=0&ProviderPageBreak=false&ReportFormat=" & layout)
+            AssertPdf(file, "Kid{T}, Kim|420.0000")
+            Assert.DoesNotContain("(300.0000)", file)
+            Assert.DoesNotContain("(120.0000)", file)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
         AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
         Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))

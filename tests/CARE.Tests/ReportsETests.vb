@@ -135,6 +135,9 @@ Public Class ReportsETests
             For Each label In {"Total Children Serviced:", "Total Families:", "Total Providers:"}
                 Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(file, "\(" & label & "\) Tj[^(]*\(([^)]*)\)").Groups(1).Value)
             Next
+            ' By payee, the payee's footer (its name, last) prints above the report footer, not over it.
+            Dim y = Function(s As String) Double.Parse(System.Text.RegularExpressions.Regex.Matches(file, " ([\d.]+) Td \(" & s & "\) Tj").Cast(Of System.Text.RegularExpressions.Match)().Last().Groups(1).Value, Globalization.CultureInfo.InvariantCulture)
+            If grouping = 4 Then Assert.True(y(Fill("Payee {T}")) > y("Total Children Serviced:"))
         Next
     End Sub
 
