@@ -1,6 +1,6 @@
 ' Stand-in for GrapeCity ActiveReports, written from the project's callers: the exports the report
 ' controllers call with a run report's document. PDF: each page with its text in Helvetica at its
-' place and its lines and shapes as plain strokes, and what passes the paper's right edge on the
+' place and its lines and shapes as plain strokes, and what the layout places past the paper on the
 ' pages that follow it. Excel (.xlsx through EPPlus) and RTF: the same text, row by row.
 Imports System.Globalization
 Imports System.IO
@@ -49,7 +49,8 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
             write(sb.ToString())
         End Sub
 
-        ' What passes a page's paper on the right prints on the pages that follow it, a paper's width at a time.
+        ' What a layout places past a page's paper on the right (a text within its control's box, not past it;
+        ' no line's or shape's end) prints on the pages that follow it, a paper's width at a time.
         Private Shared Function PaperPages(document As SectionDocument) As List(Of DocPage)
             Dim pages As New List(Of DocPage)
             For Each p In document.Pages
@@ -60,7 +61,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
                     part.Items.AddRange(p.Items.Where(Function(i) Edge(i, True) > shift AndAlso Edge(i, False) < shift + p.Width).Select(Function(i) i.Moved(-shift, 0)))
                     pages.Add(part)
                     x += p.Width
-                Loop While p.Width > 0 AndAlso p.Items.Any(Function(i) Edge(i, True) > x)
+                Loop While p.Width > 0 AndAlso p.Items.Any(Function(i) i.Kind = ItemKind.Text AndAlso Math.Min(i.X + i.W, Edge(i, True)) > x)
             Next
             Return pages
         End Function

@@ -66,5 +66,14 @@ Public Class ReportEngineJobTests
         Assert.Contains("(Kid" & T & " Kim) Tj", file)
         ' The provider's one child counted on the total line.
         Assert.Matches("\(TOTAL\) Tj ET\n(?:[^\n]*\n)?[^\n]*\(1\) Tj", file)
+        ' Its shapes and a text box's empty end lie past the paper, its texts within it: no following page.
+        Assert.Contains("/Count 1 >>", file)
+    End Sub
+
+    ' CW115's dot-leader labels run past their boxes, which lie within the paper: one page.
+    <Fact>
+    Public Sub CW115_SummaryPrintsOnItsPage()
+        Assert.Contains("/Count 1 >>", Report("/Reports/CW115Report/DisplayReport", "DivisionID", "1", "StartDate", "02/01/2026", "StopDate", "02/28/2026",
+                                              "DataSource", "1", "ReportVersion", "3", "InitialRevised", "1"))
     End Sub
 End Class
