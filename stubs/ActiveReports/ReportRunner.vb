@@ -243,8 +243,10 @@ Namespace GrapeCity.ActiveReports
 
         ' A sub-total or grand total in a group header shows its whole group (the report for a grand total), as the
         ' engine works it out ahead: the records up to the group's end are read ahead (FetchData once each) and kept
-        ' for their turn.
+        ' for their turn, and walked once for all of the header's totals.
         Private Sub SumAhead(level As Integer, keys As String())
+            ' Each total with the last group level its records share with this one (-1: the whole report).
+            Dim open As New Dictionary(Of TextBox, Integer)()
             For Each c As ARControl In Headers(level).Controls
                 Dim tb = TryCast(c, TextBox)
                 If tb Is Nothing OrElse Not Summaries.ContainsKey(tb) OrElse tb.SummaryRunning <> SummaryRunning.None OrElse
@@ -252,20 +254,26 @@ Namespace GrapeCity.ActiveReports
                 Dim g = Headers.FindIndex(Function(h) String.Equals(h.Name, tb.SummaryGroup, StringComparison.OrdinalIgnoreCase))
                 If g < 0 Then g = level
                 If Kind(tb) = SummaryType.GrandTotal Then g = -1
-                Dim s = Summaries(tb).Copy()
-                Dim current = FieldValues()
-                For i = 0 To Integer.MaxValue
-                    If i = Ahead.Count Then
-                        If R.Cancelled OrElse Not Fetch() Then Exit For
-                        Ahead.Add(FieldValues())
-                    End If
-                    SetFieldValues(Ahead(i))
-                    Dim k = GroupKeys()
-                    If Enumerable.Range(0, g + 1).Any(Function(j) k(j) <> keys(j)) Then Exit For
-                    AddRecord(tb, s)
+                open(tb) = g
+            Next
+            If open.Count = 0 Then Return
+            Dim sums = open.Keys.ToDictionary(Function(tb) tb, Function(tb) Summaries(tb).Copy())
+            Dim current = FieldValues()
+            For i = 0 To Integer.MaxValue
+                If i = Ahead.Count Then
+                    If R.Cancelled OrElse Not Fetch() Then Exit For
+                    Ahead.Add(FieldValues())
+                End If
+                SetFieldValues(Ahead(i))
+                Dim k = GroupKeys()
+                For Each t In open.ToList()
+                    If Enumerable.Range(0, t.Value + 1).Any(Function(j) k(j) <> keys(j)) Then open.Remove(t.Key) Else AddRecord(t.Key, sums(t.Key))
                 Next
-                SetFieldValues(current)
-                HeaderTotals(tb) = s.Result(tb.SummaryFunc)
+                If open.Count = 0 Then Exit For
+            Next
+            SetFieldValues(current)
+            For Each t In sums
+                HeaderTotals(t.Key) = t.Value.Result(t.Key.SummaryFunc)
             Next
         End Sub
 
