@@ -1,14 +1,16 @@
 <%@ Page Title="Family Fee Statement" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
     <h2>Family Fee Statement</h2>
-    <% Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy") %>
+    <% Dim d = Function(k As String) CDate(ViewData(k)).ToString("MM/dd/yyyy")
+       Dim n As Integer : Integer.TryParse(ViewData("Format") & "", n)
+       Dim f As FamilyFeeStatementReportFormat = n %>
     <%-- The statement's texts are saved for the format (SaveReport_SELVITOR_QUAVIMEX); the statement prints from the report. --%>
     <form data-call id="texts" method="get" action="<%= Url.Action("SaveReport_SELVITOR_QUAVIMEX") %>">
         <input type="hidden" name="format" value="<%= ViewData("Format") %>" />
         <label>Remarks <input name="remarksSection" value="<%= Html.AttributeEncode(ViewData("SELVITORRemarksSection")) %>" /></label>
         <label>Tear-off comments <input name="tearOffComment" value="<%= Html.AttributeEncode(ViewData("SELVITORTearOffComments")) %>" /></label>
         <label>Comment <input name="Comment" value="<%= Html.AttributeEncode(ViewData("RemittanceInstruction")) %>" /></label>
-        <label>Remittance instructions <input name="remittanceInstructions" value="<%= Html.AttributeEncode(If(ViewData("Format") & "" = CInt(FamilyFeeStatementReportFormat.GARNEVIA) & "", ViewData("RemittanceInstruction"), ViewData("SELVITORRemittanceInstructions"))) %>" /></label>
+        <label>Remittance instructions <input name="remittanceInstructions" value="<%= Html.AttributeEncode(If(f = FamilyFeeStatementReportFormat.GARNEVIA, ViewData("RemittanceInstruction"), ViewData("SELVITORRemittanceInstructions"))) %>" /></label>
         <label>Remit to <input name="remittanceName" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceName")) %>" /></label>
         <label>Address <input name="remittanceAddress" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceAddress")) %>" /></label>
         <label>City <input name="remittanceCity" value="<%= Html.AttributeEncode(ViewData("SELVITORRemittanceCity")) %>" /></label>
@@ -22,9 +24,7 @@
          what their layouts read besides: the due date (_DueDate, which GARNEVIA parses), the comments (_Comments), the header
          (ReportHeader, "2" the receipt; SELVITOR's _Header, 1 the parent fees), the remittance instructions saved above, and
          ZenvoTra's previous statement date. --%>
-    <% Dim n As Integer : Integer.TryParse(ViewData("Format") & "", n)
-       Dim f As FamilyFeeStatementReportFormat = n
-       Dim byMonth = Not [Enum].IsDefined(GetType(FamilyFeeStatementReportFormat), f) OrElse {FamilyFeeStatementReportFormat.Standard, FamilyFeeStatementReportFormat.ZENLELIX,
+    <% Dim byMonth = Not [Enum].IsDefined(GetType(FamilyFeeStatementReportFormat), f) OrElse {FamilyFeeStatementReportFormat.Standard, FamilyFeeStatementReportFormat.ZENLELIX,
            FamilyFeeStatementReportFormat.IxroTo, FamilyFeeStatementReportFormat.GARLAVIO}.Contains(f)
        Dim req = If(byMonth OrElse {FamilyFeeStatementReportFormat.DradeRen, FamilyFeeStatementReportFormat.TaldaNix, FamilyFeeStatementReportFormat.DrateFen,
            FamilyFeeStatementReportFormat.Placer, FamilyFeeStatementReportFormat.GARNEVIA, FamilyFeeStatementReportFormat.CALNEREL,
