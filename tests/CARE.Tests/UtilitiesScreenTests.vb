@@ -430,9 +430,14 @@ Public Class UtilitiesScreenTests
                           "(SELECT min(""CareTimeID"") FROM ""tlkpCareTime""), 0, 0, 0, false, false, false, false, false, false, false, 1 FROM ""tblSchedule"" s " &
                           "JOIN ""tblScheduleDetail"" d USING (""ScheduleID"") JOIN ""tblChild"" c USING (""ChildID"") WHERE s.""ScheduleID"" = @p0 RETURNING ""QueueID""",
                           New AttendanceFeeData().ScheduleID)
+        ' The queue locked as its page locks it; after Clear it is free and offers Lock again.
+        PageCalls.CallForm(Site, Site.GetPage("/ProviderPayment/ProviderPaymentQueue"), "AddPPQLock")
         Assert.Contains("Clear locks", Site.GetPage("/Utilities/ClearPPQLocks"))
         Site.Post("/Utilities/ClearPPQLocks/ClearPPQLocks")
         Assert.True(IsDBNull(Sql("SELECT ""LockedUserID"" FROM ""tblProviderPaymentQueue"" WHERE ""QueueID"" = @p0", queueID)))
+        Dim queue = Site.GetPage("/ProviderPayment/ProviderPaymentQueue")
+        Assert.DoesNotContain("The queue is locked by", queue)
+        Assert.Contains("AddPPQLock", queue)
     End Sub
 
     <Fact>

@@ -145,9 +145,10 @@ $$;
 CREATE OR REPLACE FUNCTION "UserSecurity_DeleteLock"("criItem" text DEFAULT NULL) RETURNS void
 LANGUAGE sql AS $$ DELETE FROM "tsysLock" WHERE "Item" = "criItem" $$;
 
--- Releases every provider payment queue record a user holds open.
+-- Releases every provider payment queue record a user holds open, and the queue's own named lock.
 CREATE OR REPLACE FUNCTION "spClearPPQLock"() RETURNS void
-LANGUAGE sql AS $$ UPDATE "tblProviderPaymentQueue" SET "LockedUserID" = NULL WHERE "LockedUserID" IS NOT NULL $$;
+LANGUAGE sql AS $$ UPDATE "tblProviderPaymentQueue" SET "LockedUserID" = NULL WHERE "LockedUserID" IS NOT NULL;
+    DELETE FROM "tsysLock" WHERE "Item" = 'Provider Payment Queue' $$;
 
 -- Specialist transfer: the user's working list (tblSpecialistTransfer) of one specialist's families to move. TypeID 1
 -- lists families by their primary specialist, any other value by every specialist. TermOption 1 leaves out families
