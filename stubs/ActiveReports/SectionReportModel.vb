@@ -413,7 +413,7 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Tag As Object
         Public Property Visible As Boolean = True
 
-        ' Whether the layout gives the height: a section without one holds its controls (ReportRunner.Render).
+        ' Whether the layout gives the height: a section without one, or laid out 0 high, holds its controls (ReportRunner.Render).
         Friend HeightSet As Boolean
         Private _height As Single
         Public Property Height As Single
