@@ -421,8 +421,7 @@ Namespace GrapeCity.ActiveReports
                 Return
             End If
             Dim np = NewPageOf(s)
-            If PendingBreak OrElse ((np = NewPage.Before OrElse np = NewPage.BeforeAfter) AndAlso HasBody) OrElse
-               (Y + band.Height > BodyBottom AndAlso HasBody) Then BreakPage(s)
+            If (PendingBreak OrElse np = NewPage.Before OrElse np = NewPage.BeforeAfter OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then BreakPage(s)
             PendingBreak = False
             ' A band taller than what is left of the page, or one with a page break, goes on over pages.
             Dim chunkStart As Single = 0, baseY = Y
@@ -437,7 +436,9 @@ Namespace GrapeCity.ActiveReports
                 AddItem(it.Moved(LeftX, baseY - chunkStart))
             Next
             Y = baseY + band.Height - chunkStart
-            HasBody = True
+            ' A page counts as printed once a band placed items on it (blank space prints nothing): no break, for a
+            ' NewPage or a band too tall, comes before that.
+            If band.Items.Count > 0 Then HasBody = True
             If np = NewPage.After OrElse np = NewPage.BeforeAfter Then PendingBreak = True
         End Sub
 

@@ -250,9 +250,9 @@ Public Class ReportsCTests
     Public Sub J176_FoodProgramEligibilityAndHeader()
         Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3", "AgencyOwnedCenter", "1", "SortBy", "1",
                         "AgencyName_Report", "Sponsor " & T}
-        ' The family is on cash aid: categorically free.
-        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026")
-        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026")
+        ' The family is on cash aid: categorically free. The one provider's rows print from page 1 (its header breaks the page only after another's).
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "1"}).ToArray()), "Kim Kid" & T, "F", "3/1/2026 - 3/31/2026", "Page 1 of 1")
+        AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", criteria.Concat({"ReportFormat", "2"}).ToArray()), "Sponsor " & T, "March", "2026", "Page 1 of 1")
         ' The Extended format's form (its layout parses the month) refuses Year and Month empty; the Standard's does not.
         Assert.Matches("^(?s)(?:(?!data-required).)*name=""Year"" data-required(?:(?!</form>).)*name=""Month"" data-required(?:(?!</form>).)*<option value=""2"">Extended", Site.GetPage("/Reports/FoodProgramEligibilityReport"))
         ' Year and Month empty, as the page comes: no month range.
