@@ -489,7 +489,7 @@ Namespace GrapeCity.ActiveReports
                 Next
                 bottom = Math.Max(bottom, c.Top + c.Height + dy + t.Item3)
             Next
-            If s.CanGrow OrElse Not s.HeightSet OrElse s.Height = 0 Then band.Height = Math.Max(band.Height, bottom)
+            If s.CanGrow OrElse s.Height = 0 Then band.Height = Math.Max(band.Height, bottom)
             If s.CanShrink Then band.Height = Math.Min(band.Height, bottom)
             Return band
         End Function

@@ -413,18 +413,8 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Tag As Object
         Public Property Visible As Boolean = True
 
-        ' Whether the layout gives the height: a section without one, or laid out 0 high, holds its controls (ReportRunner.Render).
-        Friend HeightSet As Boolean
-        Private _height As Single
+        ' A section without a height, or laid out 0 high, holds its controls (ReportRunner.Render).
         Public Property Height As Single
-            Get
-                Return _height
-            End Get
-            Set(value As Single)
-                _height = value
-                HeightSet = True
-            End Set
-        End Property
 
         Public Event Format As EventHandler
         Public Event BeforePrint As EventHandler
