@@ -467,8 +467,10 @@ Namespace GrapeCity.ActiveReports
 
             Dim band As New Band() With {.Height = s.Height}
             Dim laid As New List(Of Tuple(Of ARControl, List(Of PageItem), Single))
+            ' A section laid out with a height that cannot grow clips its controls: one that starts below it (any, when 0 high) prints nothing.
+            Dim clipped = s.HeightSet AndAlso Not s.CanGrow
             For Each c As ARControl In s.Controls
-                If Not c.Visible Then Continue For
+                If Not c.Visible OrElse (clipped AndAlso (s.Height = 0 OrElse c.Top > s.Height)) Then Continue For
                 If TypeOf c Is PageBreak Then band.Breaks.Add(c.Top)
                 Dim grow As Single = 0
                 laid.Add(Tuple.Create(c, ControlItems(c, grow), grow))
@@ -489,7 +491,7 @@ Namespace GrapeCity.ActiveReports
                 Next
                 bottom = Math.Max(bottom, c.Top + c.Height + dy + t.Item3)
             Next
-            If s.CanGrow OrElse s.Height = 0 Then band.Height = Math.Max(band.Height, bottom)
+            If Not clipped Then band.Height = Math.Max(band.Height, bottom)
             If s.CanShrink Then band.Height = Math.Min(band.Height, bottom)
             Return band
         End Function

@@ -413,8 +413,19 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Tag As Object
         Public Property Visible As Boolean = True
 
-        ' A section without a height, or laid out 0 high, holds its controls (ReportRunner.Render).
+        ' Whether the layout gives the height: a section without one holds its controls; one with a height that cannot
+        ' grow leaves out the controls below it (ReportRunner.Render).
+        Friend HeightSet As Boolean
+        Private _height As Single
         Public Property Height As Single
+            Get
+                Return _height
+            End Get
+            Set(value As Single)
+                _height = value
+                HeightSet = True
+            End Set
+        End Property
 
         Public Event Format As EventHandler
         Public Event BeforePrint As EventHandler

@@ -305,11 +305,12 @@ Public Class ReportsETests
         Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(garnishments, "\(([^()]*)\) Tj[^(]*\(Provider Count:\)").Groups(1).Value)
         ' The amount column lies past the 8.5 in paper (print width 10 in): it prints on a following page, within its 612 pt.
         Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 0, 612)
-        ' The Detail summary (its Detail laid out 0 high) prints the voucher's two lines one below the other, no line at another's height.
+        ' The Detail summary lists each of the batch's four lines once, as its rate group's row (02/01/26); its Detail, laid out
+        ' 0 high and unable to grow, prints no detail row (2/1/26) under it.
         Dim detail = Report("/Reports/VoucherReport/DisplayReport", form.Replace("ReportFormat=5", "ReportFormat=2"))
         AssertPdf(detail, "$876.40|$1,236.00")
-        Dim heights = Function(amount As String) RegularExpressions.Regex.Matches(detail, "([\d.]+) Td \(" & RegularExpressions.Regex.Escape(amount) & "\) Tj").Cast(Of RegularExpressions.Match)().Select(Function(m) m.Groups(1).Value)
-        Assert.Empty(heights("$1,000.00").Intersect(heights("\($123.60\)")))
+        Assert.Equal(4, RegularExpressions.Regex.Matches(detail, "\(02/01/26\) Tj").Count)
+        Assert.DoesNotContain("(2/1/26)", detail)
     End Sub
 
     <Fact>
