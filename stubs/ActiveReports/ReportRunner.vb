@@ -467,10 +467,11 @@ Namespace GrapeCity.ActiveReports
 
             Dim band As New Band() With {.Height = s.Height}
             Dim laid As New List(Of Tuple(Of ARControl, List(Of PageItem), Single))
-            ' A section laid out with a height that cannot grow clips its controls: one that starts below it (any, when 0 high) prints nothing.
+            ' A section laid out with a height that cannot grow clips its controls: one that starts below it (any, when 0 high)
+            ' prints nothing; one on its bottom edge, to the layout's rounding (0.001 in), stays.
             Dim clipped = s.HeightSet AndAlso Not s.CanGrow
             For Each c As ARControl In s.Controls
-                If Not c.Visible OrElse (clipped AndAlso (s.Height = 0 OrElse c.Top > s.Height)) Then Continue For
+                If Not c.Visible OrElse (clipped AndAlso (s.Height = 0 OrElse c.Top > s.Height + 0.001F)) Then Continue For
                 If TypeOf c Is PageBreak Then band.Breaks.Add(c.Top)
                 Dim grow As Single = 0
                 laid.Add(Tuple.Create(c, ControlItems(c, grow), grow))
