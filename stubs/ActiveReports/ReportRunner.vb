@@ -385,8 +385,11 @@ Namespace GrapeCity.ActiveReports
             EndPage()
             StartPage()
             PlaceFixed(Render(PH))
-            ' Open groups whose header repeats print it again, above a new group's own header.
-            Dim upTo = If(TypeOf placing Is GroupHeader, Headers.IndexOf(placing), Headers.Count)
+            ' The groups still open above the band that prints repeat their headers (those that repeat): above a group
+            ' header the groups outside it, above a group footer its own and those outside it, above the detail all.
+            Dim upTo = Headers.Count
+            If TypeOf placing Is GroupHeader Then upTo = Headers.IndexOf(placing)
+            If TypeOf placing Is GroupFooter Then upTo = Footers.IndexOf(placing) + 1
             For lv = 0 To upTo - 1
                 Dim h = Headers(lv)
                 If h.RepeatStyle <> RepeatStyle.None AndAlso ActiveGroups(lv) <> 0 Then
@@ -421,8 +424,13 @@ Namespace GrapeCity.ActiveReports
                 Return
             End If
             Dim np = NewPageOf(s)
-            If (PendingBreak OrElse np = NewPage.Before OrElse np = NewPage.BeforeAfter OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then BreakPage(s)
-            PendingBreak = False
+            ' A break that a section asks for (its own NewPage Before, or a NewPage After of one before it) is taken just
+            ' before the next band that places items; a band that places nothing (0 high or blank) leaves it pending.
+            If np = NewPage.Before OrElse np = NewPage.BeforeAfter Then PendingBreak = True
+            If band.Items.Count > 0 Then
+                If (PendingBreak OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then BreakPage(s)
+                PendingBreak = False
+            End If
             ' A band taller than what is left of the page, or one with a page break, goes on over pages.
             Dim chunkStart As Single = 0, baseY = Y
             Dim breaks = band.Breaks.OrderBy(Function(b) b).ToList()

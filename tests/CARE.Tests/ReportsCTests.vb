@@ -90,6 +90,15 @@ Public Class ReportsCTests
         AssertPdf(Report("/Reports/FiscalTransferByVoucherExportMonthSummaryReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
                          "VoucherIDTo", v, "TransferDateFrom", "04/01/2026", "TransferDateTo", "04/30/2026"),
                   "Program " & T, "Moved " & T, "934.5600")
+        ' A line of 55.55 exported in April: over the year March's page reads March over its transferred line, April's April over
+        ' its exported line, and no page holds headers only (the month footer's NewPage After waits for the band that prints).
+        Sql("INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(l, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") + 1 FROM ""tblAPLedger""), " &
+            "'Total', 55.55, 'ExportDate', '2026-04-10', 'TransferDate', null))).* FROM ""tblAPLedger"" l WHERE ""VoucherID"" = " & v)
+        Dim pages = Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
+                           "VoucherIDTo", v, "StartDate", "01/01/2026", "StopDate", "12/31/2026").Split({"/Type /Page /"}, StringSplitOptions.None).Skip(1).ToList()
+        Assert.Equal(2, pages.Count)
+        Assert.Single(pages, Function(p) System.Text.RegularExpressions.Regex.IsMatch(p, "(?s)^(?!.*(April|EXPORTED\))).*\(March, 2026.*\(VOUCHERS TRANSFERRED\).*\(1234.5600\)"))
+        Assert.Single(pages, Function(p) System.Text.RegularExpressions.Regex.IsMatch(p, "(?s)^(?!.*(March|TRANSFERRED\))).*\(April, 2026.*\(VOUCHERS EXPORTED\).*\(55.5500\)"))
     End Sub
 
     <Fact>
