@@ -22,8 +22,10 @@ fi
 if [ ! -s "$DATA/PG_VERSION" ]; then
   as_pg "$BIN/initdb" -D "$DATA" -U postgres -E UTF8 --no-locale --auth-local=trust --auth-host=scram-sha-256 >/dev/null
 fi
+# JIT off: compiling the report procedures' many-column rows (the hourly child count's 68 sub-plans) takes longer
+# than the queries, past the 30 s command timeout.
 if ! as_pg "$BIN/pg_ctl" -D "$DATA" status >/dev/null 2>&1; then
-  as_pg "$BIN/pg_ctl" -D "$DATA" -l "$DATA/server.log" -w -o "-h 127.0.0.1 -p $PORT -k $DATA" start >/dev/null
+  as_pg "$BIN/pg_ctl" -D "$DATA" -l "$DATA/server.log" -w -o "-h 127.0.0.1 -p $PORT -k $DATA -c jit=off" start >/dev/null
 fi
 
 if [ -z "$(psql_as postgres postgres -c "SELECT 1 FROM pg_roles WHERE rolname = 'care'")" ]; then
