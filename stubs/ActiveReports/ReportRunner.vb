@@ -74,6 +74,10 @@ Namespace GrapeCity.ActiveReports
         Private Page As DocPage
         Private PageW, PageH, LeftX, Y, BodyBottom As Single
         Private HasBody, PendingBreak, Started As Boolean
+        ' Page totals count a record on each page its bands print on: the one being placed (Counted), whether a band of it
+        ' printed yet (Printed), and the page totals as they stood before it was counted.
+        Private Counted, Printed As Boolean
+        Private PageBefore As Dictionary(Of TextBox, Summary)
         Private RH As ReportHeader, PH As PageHeader, DT As Detail, PF As PageFooter, RF As ReportFooter
         Private ReadOnly Headers As New List(Of GroupHeader)()
         Private ReadOnly Footers As New List(Of GroupFooter)()
@@ -158,6 +162,7 @@ Namespace GrapeCity.ActiveReports
                 End If
                 rows += 1
                 StartReport()
+                Counted = False
 
                 Dim keys = GroupKeys()
                 Dim level = 0
@@ -182,9 +187,12 @@ Namespace GrapeCity.ActiveReports
                 For lv = level To Headers.Count - 1
                     StartGroup(lv)
                 Next
+                PageBefore = Summaries.Where(Function(kv) kv.Key.SummaryType = SummaryType.PageTotal).ToDictionary(Function(kv) kv.Key, Function(kv) kv.Value.Copy())
                 For Each kv In Summaries
                     AddRecord(kv.Key, kv.Value)
                 Next
+                Counted = True
+                Printed = False
                 For lv = level To Headers.Count - 1
                     SumAhead(lv, keys)
                     Place(Render(Headers(lv)), Headers(lv))
@@ -194,6 +202,7 @@ Namespace GrapeCity.ActiveReports
                 prevValues = FieldValues()
             Loop
 
+            Counted = False
             If Not R.Cancelled Then
                 If rows = 0 Then
                     R.OnNoData()
@@ -382,8 +391,19 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Private Sub BreakPage(placing As Section)
+            ' The record whose first band opens the page counts on it, not on the page before.
+            If Counted AndAlso Not Printed Then
+                For Each kv In PageBefore
+                    Summaries(kv.Key) = kv.Value.Copy()
+                Next
+            End If
             EndPage()
             StartPage()
+            If Counted Then
+                For Each tb In PageBefore.Keys
+                    AddRecord(tb, Summaries(tb))
+                Next
+            End If
             PlaceFixed(Render(PH))
             ' The groups still open above the band that prints repeat their headers (those that repeat): above a group
             ' header the groups outside it, above a group footer its own and those outside it, above the detail all.
@@ -428,8 +448,13 @@ Namespace GrapeCity.ActiveReports
             ' before the next band that places items; a band that places nothing (0 high or blank) leaves it pending.
             If np = NewPage.Before OrElse np = NewPage.BeforeAfter Then PendingBreak = True
             If band.Items.Count > 0 Then
-                If (PendingBreak OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then BreakPage(s)
+                If (PendingBreak OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then
+                    BreakPage(s)
+                    ' Its page totals read as on the new page.
+                    If s.Controls.OfType(Of TextBox).Any(Function(t) t.SummaryType = SummaryType.PageTotal) Then band = If(Render(s), band)
+                End If
                 PendingBreak = False
+                Printed = Printed OrElse Counted
             End If
             ' A band taller than what is left of the page, or one with a page break, goes on over pages.
             Dim chunkStart As Single = 0, baseY = Y

@@ -968,7 +968,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = q."PaymentTypeID"
     LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = q."CareTimeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = q."RateTypeID"
-    ORDER BY pr."ProgramName", CASE WHEN "criSortBy" = 1 THEN coalesce(p."PayeeName", p."ProviderName") END, p."ProviderName", c."LastName", q."StartDate"
+    ORDER BY pr."ProgramName", CASE WHEN "criSortBy" = 1 THEN coalesce(p."PayeeName", p."ProviderName") END, p."ProviderName", c."LastName",
+             c."FirstName", q."ChildID", 8, 7, q."ScheduleID", q."ProgramID", ct."CareTime", pt."PaymentType", rt."RateType", q."Rate", q."StartDate"
 $$;
 
 -- The pre-voucher's grand total and its number of providers.

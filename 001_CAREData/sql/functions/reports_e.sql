@@ -1375,7 +1375,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
     LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
-    ORDER BY 27, l."BatchID", l."VoucherID", c."LastName", c."FirstName", l."StartDate"
+    ORDER BY 27, l."BatchID", l."VoucherID", c."LastName", c."FirstName", l."ChildID", 28, 29, l."ScheduleID", l."ProgramID", ct."CareTime",
+             pt."PaymentType", l."Rate", l."StartDate"
 $$;
 
 -- J241: the voucher grand totals, a line a batch: its providers' count and its sum taken once for each of them (the

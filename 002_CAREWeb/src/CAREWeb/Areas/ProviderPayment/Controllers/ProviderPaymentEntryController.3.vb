@@ -8,7 +8,7 @@ Partial Public Class ProviderPaymentEntryController
     Inherits SecureController
 
 #Region " RecalcTotal "
-    Function RecalcTotal(Rate As Decimal, Unit As Decimal) As JsonResult
+    Function RecalcTotal(Rate As Decimal?, Unit As Decimal?) As JsonResult
         Dim unitValue As Decimal = DefaultIfEmpty(Unit, 0D)
         Dim total As Decimal = DefaultIfEmpty(Rate, 0D) * unitValue
 
