@@ -115,9 +115,20 @@ Public Class ReportsBTests
 
     <Fact>
     Public Sub J142_RegisterMarksDaysWithTheLettersOfItsKey()
+        Own()
+        Const register = "/Reports/EnrollmentAttendanceRegisterReport/DisplayReport", criteria = "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1"
         ' February: present 2 and 3, excused (Ill) on the 4th, the other scheduled weekdays unexcused.
-        Assert.Contains("Kid" & T & " Kim 1 1 A U U ", ReportsATests.Texts(Report("/Reports/EnrollmentAttendanceRegisterReport/DisplayReport",
-                        "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1")))
+        Assert.Contains("Kid" & T & " Kim 1 1 A U U ", ReportsATests.Texts(Report(register, criteria)))
+        ' The 3rd attended in a second program: its row opens page 2 (the program footer's NewPage After), numbered 1 there as on page 1.
+        Sql("WITH p AS (INSERT INTO ""tblProgram"" (""ProgramName"", ""ProgramCode"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"") VALUES ('Second " & T &
+            "', 'S', false, 0, false) RETURNING ""ProgramID"") UPDATE ""tblAttendanceDetail"" d SET ""ProgramID"" = p.""ProgramID"" FROM p, ""tblAttendance"" a " &
+            "WHERE a.""AttendanceID"" = d.""AttendanceID"" AND a.""ChildID"" = " & Kid & " AND a.""AttendanceDate"" = '2026-02-03'")
+        Dim pdf = Report(register, criteria).Split({"/Type /Page /"}, StringSplitOptions.None).Skip(1).ToList()
+        Dim rtf = Report(register, criteria & "&isExcelExport=2").Split({"\page"}, StringSplitOptions.None)
+        Assert.Equal(2, pdf.Count)
+        Assert.All(pdf, Sub(page) Assert.Matches("\(1\) Tj ET[^(]*\(Kid" & T & "\)", page))
+        Assert.Equal(2, rtf.Length)
+        Assert.All(rtf, Sub(page) Assert.Contains(vbLf & "1\tab Kid" & T & "\tab Kim", page))
     End Sub
 
     <Fact>
