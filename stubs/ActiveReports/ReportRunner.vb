@@ -450,8 +450,8 @@ Namespace GrapeCity.ActiveReports
             If band.Items.Count > 0 Then
                 If (PendingBreak OrElse Y + band.Height > BodyBottom) AndAlso HasBody Then
                     BreakPage(s)
-                    ' Its page totals read as on the new page.
-                    If s.Controls.OfType(Of TextBox).Any(Function(t) t.SummaryType = SummaryType.PageTotal) Then band = If(Render(s), band)
+                    ' A band of the record being placed shows its page totals as on the new page; a footer keeps those it was laid out with.
+                    If Counted AndAlso s.Controls.OfType(Of TextBox).Any(Function(t) t.SummaryType = SummaryType.PageTotal) Then band = If(Render(s), band)
                 End If
                 PendingBreak = False
                 Printed = Printed OrElse Counted
