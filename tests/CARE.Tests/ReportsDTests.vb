@@ -262,16 +262,18 @@ Public Class ReportsDTests
 
     <Fact>
     Public Sub J201_ChildAndRateLinesTotalTheirGroup()
-        ' A second queued line of the child at the same rate (120 for March 1-15): the summary's child line and the
-        ' detail summary's rate line, both in group headers, print the two lines' 420, neither line's own.
+        ' A second queued line of the child at the same rate (120 for March 20-25) and one at 35 between them (70 for March
+        ' 10-15): the summary's child line prints the three lines' 490, the detail summary's rate line the 60 group's 7 units
+        ' and 420 as one row (not split by the 35 row), neither line's own.
         Sql($"INSERT INTO ""tblProviderPaymentQueue"" (""QueueSubmissionDate"", ""ControlNumber"", ""UserID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"",
               ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""OnHold"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
-              SELECT ""QueueSubmissionDate"", 'R{T}', 1, ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"", '2026-03-01', '2026-03-15', ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
-                     60, 2, 120, false, false, false, false, false, false, false FROM ""tblProviderPaymentQueue"" WHERE ""ControlNumber"" = 'Q{T}'")
-        For Each layout In {"1", "2"}
+              SELECT ""QueueSubmissionDate"", 'R{T}', 1, ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"", v.s, v.e, ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
+                     v.r, 2, v.r * 2, false, false, false, false, false, false, false FROM ""tblProviderPaymentQueue"",
+                     (VALUES (timestamp '2026-03-20', timestamp '2026-03-25', 60), ('2026-03-10', '2026-03-15', 35)) v(s, e, r) WHERE ""ControlNumber"" = 'Q{T}'")
+        For Each layout In {"1|490.0000", "2|7.0000|420.0000|70.0000"}
             Dim file = Report("/Reports/PreVoucherReport/DisplayReport", "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
-                              "&OnHold=2&SortBy=0&ProviderPageBreak=false&ReportFormat=" & layout)
-            AssertPdf(file, "Kid{T}, Kim|420.0000")
+                              "&OnHold=2&SortBy=0&ProviderPageBreak=false&ReportFormat=" & layout(0))
+            AssertPdf(file, "Kid{T}, Kim" & layout.Substring(1))
             Assert.DoesNotContain("(300.0000)", file)
             Assert.DoesNotContain("(120.0000)", file)
         Next

@@ -286,15 +286,17 @@ Public Class ReportsETests
 
     <Fact>
     Public Sub J241_ABatchOfTwoProvidersTotalsOnceAndListsOnlyTheGarnishmentWithheld()
-        ' A batch of 1,236.00 to this provider and a second, 123.60 withheld from this one and paid to the second, as the posting writes it.
+        ' A batch of 1,236.00 to this provider (its 1,000.00 in lines of 100 for 2/1-2/10 and 2/21-2/28 and one of 50 between
+        ' them) and a second, 123.60 withheld from this one and paid to the second, as the posting writes it.
         Dim batch = Sql(Fill("DO $$ DECLARE b int := (SELECT max(""BatchID"") + 1 FROM ""tblAPLedger""); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g int; BEGIN
             INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
             INSERT INTO ""tblProviderGarnishment"" (""ProviderID"", ""GarnishmentType"", ""GarnishmentRate"", ""GarnishmentTotal"", ""StartDate"", ""StopDate"", ""PayTo"") VALUES ({Prov}, 2, 123.6, 123.6, '2026-01-01', '2026-12-31', pay) RETURNING ""ProviderGarnishmentID"" INTO g;
             INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", ""ProviderGarnishmentID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
                 ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
-            SELECT l.""LedgerDate"", b, v.n, CASE WHEN v.n < 3 THEN l.""FamilyID"" END, l.""ChildID"", l.""ProgramID"", v.prov, v.g, l.""StartDate"", l.""StopDate"", l.""PaymentTypeID"", l.""RateTypeID"", l.""CareTimeID"",
-                v.t, 1, v.t, false, 1, false, false, false, 0, false, false, false, false
-            FROM ""tblAPLedger"" l, (VALUES (1, {Prov}, NULL, 1000), (2, pay, NULL, 236), (1, {Prov}, g, -123.6), (3, pay, g, 123.6)) v(n, prov, g, t) WHERE l.""VoucherID"" = 7001 AND l.""ProviderID"" = {Prov};
+            SELECT l.""LedgerDate"", b, v.n, CASE WHEN v.n < 3 THEN l.""FamilyID"" END, l.""ChildID"", l.""ProgramID"", v.prov, v.g, l.""StartDate"" + v.d * interval '1 day', l.""StopDate"" - v.e * interval '1 day', l.""PaymentTypeID"", l.""RateTypeID"", l.""CareTimeID"",
+                v.t / v.u, v.u, v.t, false, 1, false, false, false, 0, false, false, false, false
+            FROM ""tblAPLedger"" l, (VALUES (1, {Prov}, NULL, 400, 4, 0, 18), (1, {Prov}, NULL, 200, 4, 10, 8), (1, {Prov}, NULL, 400, 4, 20, 0), (2, pay, NULL, 236, 1, 0, 0),
+                (1, {Prov}, g, -123.6, 1, 0, 18), (3, pay, g, 123.6, 1, 0, 18)) v(n, prov, g, t, u, d, e) WHERE l.""VoucherID"" = 7001 AND l.""ProviderID"" = {Prov};
             END $$; SELECT max(""BatchID"") FROM ""tblAPLedger"" WHERE ""Total"" = 236"))
         Dim form = "DivisionID=0&SortBy=p,1&ReportFormat=5&BatchIDFrom=" & batch.ToString() & "&BatchIDTo=" & batch.ToString()
         AssertPdf(Report("/Reports/VoucherReport/DisplayReport", form), "2|1236.0000")
@@ -305,10 +307,10 @@ Public Class ReportsETests
         Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(garnishments, "\(([^()]*)\) Tj[^(]*\(Provider Count:\)").Groups(1).Value)
         ' The amount column lies past the 8.5 in paper (print width 10 in): it prints on a following page, within its 612 pt.
         Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 0, 612)
-        ' The Detail summary lists each of the batch's four lines once, as its rate group's row (02/01/26); its Detail, laid out
-        ' 0 high and unable to grow, prints no detail row (2/1/26) under it.
+        ' The Detail summary lists each of the batch's rate groups once, as its row (02/01/26 but the 50's 02/11/26), the 100s as
+        ' one (8 units, 800.00); its Detail, laid out 0 high and unable to grow, prints no detail row (2/1/26) under it.
         Dim detail = Report("/Reports/VoucherReport/DisplayReport", form.Replace("ReportFormat=5", "ReportFormat=2"))
-        AssertPdf(detail, "$876.40|$1,236.00")
+        AssertPdf(detail, "$876.40|$1,236.00|02/11/26|8.00|$800.00")
         Assert.Equal(4, RegularExpressions.Regex.Matches(detail, "\(02/01/26\) Tj").Count)
         Assert.DoesNotContain("(2/1/26)", detail)
     End Sub
