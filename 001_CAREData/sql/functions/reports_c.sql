@@ -130,7 +130,7 @@ LANGUAGE sql STABLE AS $$
       AND v."ExportDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
       AND ("criVoucherIDFrom" = 0 OR v."VoucherID" >= "criVoucherIDFrom") AND ("criVoucherIDTo" = 0 OR v."VoucherID" <= "criVoucherIDTo")
       AND ("criProgramID" = 0 OR v."ProgramID" = "criProgramID")
-    ORDER BY v."VoucherID", pr."ProviderName", c."LastName"
+    ORDER BY date_trunc('month', v."ExportDate"), v."ProgramID", 4, v."VoucherID", pr."ProviderName", c."LastName"
 $$;
 
 -- Transferred voucher amounts summed by export month and transfer month, from one program to another
@@ -287,15 +287,17 @@ $$;
 -- ChildCareCenter 1), with a 1 in each half hour from 6:30 to 22:00 that its schedule covers and no value in the others
 -- (the layouts' subtotals count the values), the classroom's count of
 -- children that day, its maximum enrollment (0 where none was saved), its primary teacher, and (HasService) whether
--- any child of the classroom is there in that half hour; SortBy 1 orders the children by start time. db.sh drops the
--- functions first.
+-- any child of the classroom is there in that half hour; SortBy 1 orders the children by start time. Rows come in the
+-- order of the layouts' groups (date, provider name where the layout groups on it (provname), class name, provider,
+-- classroom). db.sh drops the functions first.
 DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
 CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
     "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
     "TeacherName" text, "ChildTeacherName" text,
     "_630" integer, "_700" integer, "_730" integer, "_800" integer, "_830" integer, "_900" integer, "_930" integer, "_1000" integer, "_1030" integer, "_1100" integer, "_1130" integer, "_1200" integer, "_1230" integer, "_1300" integer, "_1330" integer, "_1400" integer, "_1430" integer, "_1500" integer, "_1530" integer, "_1600" integer, "_1630" integer, "_1700" integer, "_1730" integer, "_1800" integer, "_1830" integer, "_1900" integer, "_1930" integer, "_2000" integer, "_2030" integer, "_2100" integer, "_2130" integer, "_2200" integer,
     "HasService_630" integer, "HasService_700" integer, "HasService_730" integer, "HasService_800" integer, "HasService_830" integer, "HasService_900" integer, "HasService_930" integer, "HasService_1000" integer, "HasService_1030" integer, "HasService_1100" integer, "HasService_1130" integer, "HasService_1200" integer, "HasService_1230" integer, "HasService_1300" integer, "HasService_1330" integer, "HasService_1400" integer, "HasService_1430" integer, "HasService_1500" integer, "HasService_1530" integer, "HasService_1600" integer, "HasService_1630" integer, "HasService_1700" integer, "HasService_1730" integer, "HasService_1800" integer);
-CREATE OR REPLACE FUNCTION "rptcHourlyChildCount"(div integer, prov integer, cls integer, center integer, ds timestamp, de timestamp, sortby integer)
+CREATE OR REPLACE FUNCTION "rptcHourlyChildCount"(div integer, prov integer, cls integer, center integer, ds timestamp, de timestamp, sortby integer,
+    provname boolean DEFAULT true)
 RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     WITH k AS (
         SELECT s."ProviderID", pr."ProviderName", s."ClassroomID", cl."ClassName", coalesce(cl."MaximumEnrollment", 0) "MaximumEnrollment", g::timestamp d,
@@ -325,7 +327,8 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL (SELECT t."FirstName" || ' ' || t."LastName" n FROM "tblClassroomTeacher" t WHERE t."ClassroomID" = k."ClassroomID"
                        AND coalesce(t."StartDate", '-infinity') <= k.d AND coalesce(t."StopDate", 'infinity') >= k.d
                        ORDER BY t."PrimaryTeacher" DESC LIMIT 1) te ON true
-    ORDER BY k."ProviderName", k."ClassName", k.d, CASE WHEN sortby = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
+    ORDER BY k.d, CASE WHEN provname THEN k."ProviderName" END, k."ClassName", k."ProviderName", k."ProviderID", k."ClassroomID",
+             CASE WHEN sortby = 1 THEN k.t1::text ELSE k."Child" END, k."Child"
 $$;
 DO $$
 DECLARE n text;
@@ -336,7 +339,7 @@ BEGIN
         EXECUTE format('CREATE OR REPLACE FUNCTION %I("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0,
             "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
             RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $f$ SELECT * FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID",
-            "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") $f$', n);
+            "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", %L) $f$', n, n <> 'srptHourlyChildCount_Default');
     END LOOP;
 END
 $$;
@@ -349,7 +352,7 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
                SELECT key, coalesce(sum(value::int), 0) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
     FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") r
     GROUP BY r."ProviderName", r."ClassName", r."ClassroomID", r."CalendarDate"
-    ORDER BY r."ProviderName", r."ClassName", r."CalendarDate"
+    ORDER BY extract(isodow FROM r."CalendarDate"), r."ProviderName", min(r."ProviderID"), r."ClassName", r."CalendarDate"
 $$;
 
 -- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.

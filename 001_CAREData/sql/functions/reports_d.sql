@@ -161,7 +161,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criBatchIDStart", 0) = 0 OR l."BatchID" >= "criBatchIDStart")
       AND (coalesce("criBatchIDStop", 0) = 0 OR l."BatchID" <= "criBatchIDStop")
     GROUP BY f."CaseNumber", c."GEARSClientID", coalesce(l."IssueDate", l."LedgerDate"), l."ChildID", l."ProviderID", l."BatchID"
-    ORDER BY f."CaseNumber", l."ChildID"
+    ORDER BY l."BatchID", f."CaseNumber", l."ChildID"
 $$;
 
 -- Payment summary: a row a family and month of the ledger dates: the children paid for and the total, the
@@ -1203,7 +1203,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblProgram" pr ON pr."ProgramID" = v.prog
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     GROUP BY a."AgencyName", p."ProviderID", p."ProviderName", p."PayeeName", p."ProviderAPID", pt."ProviderType", v.m, pr."ProgramName", pr."GLNumber"
-    ORDER BY p."ProviderName", v.m, 9
+    ORDER BY v.m, p."ProviderName", p."ProviderID", 9
 $$;
 
 CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentList"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -1226,7 +1226,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
     GROUP BY 1, date_trunc('month', (x.l)."LedgerDate"), p."ProviderID", p."ProviderName", x."MethodOfPayment", x."Technician", f."FamilyID",
              f."PrimaryLastName", f."PrimaryFirstName", x."SpecialistID", c."ChildID", c."LastName", c."FirstName", pr."ProgramCode"
-    ORDER BY date_trunc('month', (x.l)."LedgerDate"), p."ProviderName", 7, 10
+    ORDER BY x."SpecialistID", pr."ProgramCode", date_trunc('month', (x.l)."LedgerDate"), p."ProviderName", p."ProviderID", 7, f."FamilyID", 10, c."ChildID"
 $$;
 
 CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentStatement"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -1255,7 +1255,7 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblFamily" f ON f."FamilyID" = v.fam JOIN "tblChild" c ON c."ChildID" = v.kid
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
-    ORDER BY p."ProviderName", v.m, 16, 18
+    ORDER BY v.m, p."ProviderName", v.prov, 16, v.fam, 18, v.kid
 $$;
 
 -- Monthly amount paid: by technician and voucher month, the families, children, costs, fees and payments of each care
@@ -1293,7 +1293,7 @@ LANGUAGE sql STABLE AS $$
     FROM v LEFT JOIN "tblProgram" pr ON pr."ProgramID" = (v.l)."ProgramID"
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     GROUP BY a."AgencyName", a."Phone", a."FaxNumber", a."Website", a."Address1", a."City", a."State", a."ZipCode", v.m, v."Technician"
-    ORDER BY v.m, v."Technician"
+    ORDER BY v.m, 9, 10, v."Technician"
 $$;
 
 CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_MonthlyProgramSummary"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
@@ -1310,7 +1310,7 @@ LANGUAGE sql STABLE AS $$
                        "criDivisionID", "criProviderTypeID", "criProviderID", "criProgramGroupID", "criProgramID", "criUserID") x
     JOIN "tblProgram" pr ON pr."ProgramID" = (x.l)."ProgramID"
     GROUP BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramID", pr."ProgramName"
-    ORDER BY date_trunc('month', (x.l)."LedgerDate"), x."Technician", pr."ProgramName"
+    ORDER BY date_trunc('month', (x.l)."LedgerDate"), pr."ProgramName", pr."ProgramID", x."Technician"
 $$;
 
 CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCareInvoice"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
