@@ -102,6 +102,19 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
+    Public Sub J173_TwoExportMonthsPrintEachMonthOnce()
+        ' Our voucher's line again as the next voucher, exported in April, and as the one after, exported in March: March prints once, both its vouchers under it.
+        Dim v = CInt(Voucher)
+        Sql("INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(l, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + i, " &
+            "'VoucherID', l.""VoucherID"" + i, 'ExportDate', CASE i WHEN 1 THEN '2026-04-10' ELSE '2026-03-20' END))).* FROM ""tblAPLedger"" l, generate_series(1, 2) i WHERE ""VoucherID"" = " & v)
+        Dim texts = ReportsATests.Texts(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v.ToString(),
+            "VoucherIDTo", (v + 2).ToString(), "ProgramID", Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'").ToString(),
+            "StartDate", "01/01/2026", "StopDate", "12/31/2026"))
+        Assert.Single(System.Text.RegularExpressions.Regex.Matches(texts, "March, 2026 for FY 2026"))
+        Assert.Matches("March, 2026 .*" & v & " .*" & (v + 2) & " .*April, 2026 .*" & (v + 1) & " ", texts)
+    End Sub
+
+    <Fact>
     Public Sub J177_FoodProgramSnackSheet()
         AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                          "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
@@ -210,6 +223,23 @@ Public Class ReportsCTests
         AssertPdf(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                          "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"), "Room " & T, "Kid" & T & ", Kim")
     End Sub
+    <Fact>
+    Public Sub J179_TwoProvidersOnOneDayPrintUnderThatDay()
+        ' Provider {T}b's classroom has our child on the same days: the standard layout prints Monday's classrooms of both providers, then Tuesday's.
+        Sql("DO $$ DECLARE s int := (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ProviderID"" = " & Prov & "); p2 int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); " &
+            "c2 int := (SELECT max(""ClassroomID"") + 1 FROM ""tblClassroom""); s2 int := (SELECT max(""ScheduleID"") + 1 FROM ""tblSchedule""); " &
+            "d2 int := (SELECT max(""ScheduleDetailID"") + 1 FROM ""tblScheduleDetail""); BEGIN " &
+            "INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(x, jsonb_build_object('ProviderID', p2, 'ProviderName', 'Provider " & T & "b'))).* FROM ""tblProvider"" x WHERE ""ProviderID"" = " & Prov & "; " &
+            "INSERT INTO ""tblClassroom"" SELECT (jsonb_populate_record(x, jsonb_build_object('ClassroomID', c2, 'ProviderID', p2))).* FROM ""tblClassroom"" x WHERE ""ProviderID"" = " & Prov & "; " &
+            "INSERT INTO ""tblSchedule"" SELECT (jsonb_populate_record(x, jsonb_build_object('ScheduleID', s2, 'ProviderID', p2, 'ClassroomID', c2))).* FROM ""tblSchedule"" x WHERE ""ScheduleID"" = s; " &
+            "INSERT INTO ""tblScheduleDetail"" SELECT (jsonb_populate_record(x, jsonb_build_object('ScheduleDetailID', d2, 'ScheduleID', s2))).* FROM ""tblScheduleDetail"" x WHERE ""ScheduleID"" = s; " &
+            "INSERT INTO ""tlnkScheduleDetailDay"" (""ScheduleDetailID"", ""DayID"") SELECT d2, dd.""DayID"" FROM ""tlnkScheduleDetailDay"" dd JOIN ""tblScheduleDetail"" d ON d.""ScheduleDetailID"" = dd.""ScheduleDetailID"" WHERE d.""ScheduleID"" = s; END $$")
+        Dim texts = ReportsATests.Texts(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", "", "AgencyOwnedCenter", "1",
+                                               "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0"))
+        Assert.Matches("Monday HOURLY COUNT OF CHILDREN Provider " & T & " .*Monday HOURLY COUNT OF CHILDREN Provider " & T & "b .*Tuesday HOURLY COUNT OF CHILDREN Provider " & T & " ", texts)
+        Assert.DoesNotMatch("Tuesday HOURLY.*Monday HOURLY", texts)
+    End Sub
+
     <Fact>
     Public Sub J162_PaymentPlanQueue()
         Dim plan = Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""Description"" = 'Plan " & T & "'")

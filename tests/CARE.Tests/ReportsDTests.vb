@@ -81,6 +81,20 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J195_TwoFamiliesInTwoBatchesPrintEachBatchOnce()
+        ' A second family (case CASE{T}b) paid in the same batches 1 and 2: each batch prints once, with both families.
+        Sql("DO $$ DECLARE f2 int := (SELECT max(""FamilyID"") + 1 FROM ""tblFamily""); k2 int := (SELECT max(""ChildID"") + 1 FROM ""tblChild""); BEGIN " &
+            "INSERT INTO ""tblFamily"" SELECT (jsonb_populate_record(x, jsonb_build_object('FamilyID', f2, 'CaseNumber', 'CASE" & T & "b'))).* FROM ""tblFamily"" x WHERE ""FamilyID"" = " & Fam & "; " &
+            "INSERT INTO ""tblChild"" SELECT (jsonb_populate_record(x, jsonb_build_object('ChildID', k2, 'FamilyID', f2))).* FROM ""tblChild"" x WHERE ""ChildID"" = " & Kid & "; " &
+            "INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(x, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + row_number() OVER (), " &
+            "'ChildID', k2, 'FamilyID', f2))).* FROM ""tblAPLedger"" x WHERE ""ChildID"" = " & Kid & "; END $$")
+        Dim texts = ReportsATests.Texts(Report("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=04/30/2026&BatchNumberFrom=1&BatchNumberTo=2"))
+        Assert.Contains("CASE" & T & "b", texts)
+        Assert.Single(System.Text.RegularExpressions.Regex.Matches(texts, "Batch #: 1 "))
+        Assert.Single(System.Text.RegularExpressions.Regex.Matches(texts, "Batch #: 2 "))
+    End Sub
+
+    <Fact>
     Public Sub J184_DateChecks()
         Assert.Contains("You must enter a start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StopDate=02/13/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StartDate=02/13/2026&StopDate=02/02/2026"))
@@ -331,6 +345,26 @@ Public Class ReportsDTests
         ' April's voucher pays 550 for March, whose family fee is 50: the cost of care is 600.
         AssertPdf(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
                          "&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026"), texts)
+    End Sub
+
+    <Theory>
+    <InlineData("0", "March 2026 Month of Payment: 2 Number of Providers: 2469.1200 Provider Total:.*April 2026 Month of Payment: 2 Number of Providers: 1100.0000 Provider Total:")>
+    <InlineData("2", "^(?!.*LIST P{T}b .*LIST P{T} ).*LIST P{T} .*LIST P{T}b ")>
+    Public Sub J194_TwoProvidersInTwoMonthsPrintEachGroupOnce(format As String, pattern As String)
+        ' Provider {T}b paid as ours in March and April, in program P{T}b; both programs in one group: the pay voucher prints each month
+        ' once with both providers, the payment list each program once with both months.
+        Sql("DO $$ DECLARE p2 int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g2 int := (SELECT max(""ProgramID"") + 1 FROM ""tblProgram""); " &
+            "pg int := (SELECT coalesce(max(""ProgramGroupID""), 0) + 1 FROM ""tlkpProgramGroup""); BEGIN " &
+            "INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(x, jsonb_build_object('ProviderID', p2, 'ProviderName', 'Provider " & T & "b'))).* FROM ""tblProvider"" x WHERE ""ProviderID"" = " & Prov & "; " &
+            "INSERT INTO ""tblProgram"" SELECT (jsonb_populate_record(x, jsonb_build_object('ProgramID', g2, 'ProgramName', 'Program " & T & "b', 'ProgramCode', 'P" & T & "b'))).* FROM ""tblProgram"" x WHERE ""ProgramID"" = " & Prog & "; " &
+            "INSERT INTO ""tlkpProgramGroup"" (""ProgramGroupID"", ""ProgramGroup"", ""TSEPreventPresentMonth"", ""TSEPreventFutureMonth"", ""TSEPreventPriorFiscalStart"") VALUES (pg, 'Group " & T & "', false, false, false); " &
+            "INSERT INTO ""tlnkProgramGroupProgram"" (""ProgramGroupID"", ""ProgramID"") VALUES (pg, " & Prog & "), (pg, g2); " &
+            "INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(x, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + row_number() OVER (), " &
+            "'ProviderID', p2, 'ProgramID', g2))).* FROM ""tblAPLedger"" x WHERE ""ProviderID"" = " & Prov & "; END $$")
+        Dim group = Sql("SELECT ""ProgramGroupID"" FROM ""tlkpProgramGroup"" WHERE ""ProgramGroup"" = 'Group " & T & "'")
+        Dim texts = ReportsATests.Texts(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
+                                               "&DivisionID=0&ProgramGroupID=" & group.ToString() & "&VoucherStartDate=03/01/2026&VoucherStopDate=04/30/2026"))
+        Assert.Matches("(?s)" & pattern.Replace("{T}", T), texts)
     End Sub
 
     <Fact>
