@@ -932,7 +932,8 @@ $$;
 
 -- The pre-voucher: each queued payment with its program, payee (the provider, or the family when paid to the
 -- family), provider, child (age at the service start), case, family's primary specialist and control number; the
--- number of providers in all. SortBy 1 by payee, else by provider.
+-- number of providers in all. The rows come in the layouts' groups: payee, provider, child, then the Detail summary's
+-- month and rate groups.
 CREATE OR REPLACE FUNCTION "srptPreVoucher"("criDivisionID" double precision DEFAULT 0, "criControlNumberFrom" text DEFAULT NULL,
     "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
     "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" double precision DEFAULT NULL,
@@ -968,8 +969,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = q."PaymentTypeID"
     LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = q."CareTimeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = q."RateTypeID"
-    ORDER BY pr."ProgramName", CASE WHEN "criSortBy" = 1 THEN coalesce(p."PayeeName", p."ProviderName") END, p."ProviderName", c."LastName",
-             c."FirstName", q."ChildID", 8, 7, q."ScheduleID", q."ProgramID", ct."CareTime", pt."PaymentType", rt."RateType", q."Rate", q."StartDate"
+    ORDER BY 17, 16, p."ProviderName", q."ProviderID", 24, q."ChildID", 8, 7, q."ScheduleID", q."ProgramID", ct."CareTime", pt."PaymentType",
+             rt."RateType", q."Rate", q."StartDate"
 $$;
 
 -- The pre-voucher's grand total and its number of providers.
@@ -1076,6 +1077,7 @@ LANGUAGE sql STABLE AS $$
            c."FirstName", c."LastName"
     FROM "srptPreVoucher"("criUserID" => coalesce("criUserID", -1)) x
     JOIN "tblChild" c ON c."ChildID" = x."ChildID"
+    ORDER BY x."PayeeID", x."ProviderID", c."LastName", c."FirstName", x."ChildID", x."StartDate"
 $$;
 
 -- The pre-voucher in the NorreZa layout (PreVoucherReportFormat 2): the rows of srptPreVoucher with the month of care
@@ -1097,6 +1099,7 @@ LANGUAGE sql STABLE AS $$
         "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
         "criVoucherDate") x
+    ORDER BY x."ProgramName", x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month", x."StartDate"
 $$;
 
 -- The pre-voucher's detail summary in the DradeRen layout (PreVoucherReportFormat 4, report format 2): the rows of
@@ -1119,6 +1122,7 @@ LANGUAGE sql STABLE AS $$
         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
         "criVoucherDate") x
     JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
+    ORDER BY x."ProgramName", x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month", x."StartDate"
 $$;
 
 -- The payment entry's pre-voucher in the GARNEVIA layout (PreVoucherTSReportFormat 2): the user's own queued payments

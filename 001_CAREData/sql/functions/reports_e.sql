@@ -1335,7 +1335,9 @@ $$;
 
 -- J241: the voucher lines (the provider payment history's ledger rows, "ppLedger") with their provider, family, child and
 -- program, and the number of providers; SortValue is the provider name (sort 1), the payee (2), the control number (3)
--- or the batch and voucher (else).
+-- or the batch and voucher (else), then the family where the family is paid, so that the layouts' payee group (SortValue
+-- and ProviderID) keeps each payee apart. The rows come in the layouts' groups: batch, payee (in the sort's order),
+-- child, then the Detail summary's voucher, child, month and rate groups.
 CREATE OR REPLACE FUNCTION "srptVoucher"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1359,8 +1361,7 @@ LANGUAGE sql STABLE AS $$
            l."FamilyID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"), p."ProviderID", p."ProviderAPID",
            CASE WHEN l."PayFamily" = 1 THEN 'Family' ELSE 'Provider' END, p."ProviderName", l."ChildID", f."CaseNumber", l."VoucherID", l."LedgerDate",
            c."LastName", c."FirstName", l."Notes",
-           CASE "criSortBy" WHEN 1 THEN p."ProviderName" WHEN 2 THEN "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID") WHEN 3 THEN l."ControlNumber"
-                ELSE lpad(l."BatchID"::text, 10, '0') || lpad(l."VoucherID"::text, 10, '0') END,
+           concat(s.v, CASE WHEN l."PayFamily" = 1 THEN ' / ' || l."FamilyID" END),
            extract(year FROM l."StartDate")::int, extract(month FROM l."StartDate")::int, l."ControlNumber", g."ProgramCode", rt."RateTypeCode",
            l."ProviderGarnishmentID"
     FROM "ppLedger"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom",
@@ -1375,8 +1376,10 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID"
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"
     LEFT JOIN "tlkpCareTime" ct ON ct."CareTimeID" = l."CareTimeID"
-    ORDER BY 27, l."BatchID", l."VoucherID", c."LastName", c."FirstName", l."ChildID", 28, 29, l."ScheduleID", l."ProgramID", ct."CareTime",
-             pt."PaymentType", l."Rate", l."StartDate"
+    CROSS JOIN LATERAL (SELECT CASE "criSortBy" WHEN 1 THEN p."ProviderName" WHEN 2 THEN "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID")
+                                    WHEN 3 THEN l."ControlNumber" ELSE lpad(l."BatchID"::text, 10, '0') || lpad(l."VoucherID"::text, 10, '0') END) s(v)
+    ORDER BY l."BatchID", s.v, p."ProviderID", 27, c."LastName", c."FirstName", 18, l."VoucherID", l."ChildID", 28, 29, l."ScheduleID", l."ProgramID",
+             ct."CareTime", pt."PaymentType", l."Rate", l."StartDate"
 $$;
 
 -- J241: the voucher grand totals, a line a batch: its providers' count and its sum taken once for each of them (the
@@ -1462,7 +1465,7 @@ RETURNS TABLE ("ProviderCount" bigint, "ProgramCode" text, "Units" numeric, "Rat
                "FamilyID" integer, "ProviderID" integer, "ProviderAPID" text, "PayProvider" boolean, "PayFamily" boolean, "LastName" text, "FirstName" text)
 LANGUAGE sql STABLE AS $$
     SELECT v."ProviderCount", v."ProgramCode", v."Units", coalesce(v."RateTypeCode", left(v."RateType", 1)), v."Rate", v."Total", v."ScheduleID",
-           to_char(v."StartDate", 'MM/YYYY'), v."ChildID", row_number() OVER (PARTITION BY v."BatchID" ORDER BY v."Payee", v."LastName", v."FirstName", v."StartDate"),
+           to_char(v."StartDate", 'MM/YYYY'), v."ChildID", row_number() OVER (PARTITION BY v."BatchID" ORDER BY v."Payee", v."LastName", v."FirstName", v."ChildID", v."StartDate"),
            count(*) OVER (PARTITION BY v."BatchID"), v."BatchID", v."Payee", v."CaseNumber", v."FamilyID", v."ProviderID", v."ProviderAPID",
            v."PayWho" = 'Provider', v."PayWho" = 'Family', v."LastName", v."FirstName"
     FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
