@@ -279,6 +279,32 @@ Public Class ReportsDTests
         Next
     End Sub
 
+    <Theory>
+    <InlineData("(30, 2, false, 'Z'), (40, 5, false, 'Second')", "Payee {T}|360.0000|Second {T}|200.0000")>
+    <InlineData("(30, 2, false, ''), (35, 2, true, '')", "Payee {T}|360.0000|Pat Fam{T}|70.0000")>
+    Public Sub J201_EachPayeePrintsOnceWithItsTotal(lines As String, totals As String)
+        ' Beside the provider's 300 (Q{T}, 60 x 5) a line of its 60 (30 x 2), in a second program (Z) with a second provider's
+        ' 200 in the first, or with the family's 70 paid to it: each payee prints once with its total, in every layout.
+        Sql($"DO $$ DECLARE pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); z int; BEGIN
+              INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
+              INSERT INTO ""tblProgram"" (""ProgramName"", ""ProgramCode"", ""Inactive"", ""RMRDescriptionID"", ""UseProviderRMR"") VALUES ('Program {T} Z', 'Z{T}', false, 0, false) RETURNING ""ProgramID"" INTO z;
+              INSERT INTO ""tblProviderPaymentQueue"" (""QueueSubmissionDate"", ""ControlNumber"", ""UserID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ScheduleID"", ""ProviderID"",
+              ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""OnHold"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
+              SELECT ""QueueSubmissionDate"", ""ControlNumber"", 1, ""FamilyID"", ""ChildID"", CASE v.o WHEN 'Z' THEN z ELSE ""ProgramID"" END, ""ScheduleID"", CASE v.o WHEN 'Second' THEN pay ELSE ""ProviderID"" END,
+                     ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"", v.r, v.u, v.r * v.u, false, false, v.f, false, false, false, false
+              FROM ""tblProviderPaymentQueue"", (VALUES {lines}) v(r, u, f, o) WHERE ""ControlNumber"" = 'Q{T}'; END $$")
+        For Each layout In {1, 2, 3}
+            Dim file = Report("/Reports/PreVoucherReport/DisplayReport", "DivisionID=0&ControlNumberFrom=Q{T}&ControlNumberTo=Q{T}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
+                              "&OnHold=2&SortBy=0&ProviderPageBreak=false&ReportFormat=" & layout)
+            Dim part = totals.Replace("{T}", T).Split("|"c)
+            For i = 0 To 2 Step 2
+                Dim printed = RegularExpressions.Regex.Matches(file, "\(([^()]*)\) Tj[^(]*\(" & part(i) & " Total:\)")
+                Assert.Equal(1, printed.Count)
+                Assert.Equal(part(i + 1), printed(0).Groups(1).Value)
+            Next
+        Next
+    End Sub
+
     <Fact>
     Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
         AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")

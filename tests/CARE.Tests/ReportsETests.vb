@@ -315,6 +315,43 @@ Public Class ReportsETests
         Assert.DoesNotContain("(2/1/26)", detail)
     End Sub
 
+    ''' <summary>Adds ledger lines copied from voucher 7001 in new batches (v: batch offset, voucher, provider, total, PayFamily; pay is a
+    ''' second provider); the first new batch.</summary>
+    Private Function Batches(values As String) As Integer
+        Return CInt(Sql(Fill("DO $$ DECLARE b int := (SELECT max(""BatchID"") + 1 FROM ""tblAPLedger""); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); BEGIN
+            INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
+            INSERT INTO ""tblAPLedger"" (""LedgerDate"", ""BatchID"", ""VoucherID"", ""FamilyID"", ""ChildID"", ""ProgramID"", ""ProviderID"", ""StartDate"", ""StopDate"", ""PaymentTypeID"", ""RateTypeID"", ""CareTimeID"",
+                ""Rate"", ""Units"", ""Total"", ""InExcessOfMonthlyRMR"", ""UserID"", ""Void"", ""Exported"", ""DirectDepositExport"", ""PayFamily"", ""Breakfast"", ""Lunch"", ""Snack"", ""Dinner"")
+            SELECT l.""LedgerDate"", b + v.d, v.n, l.""FamilyID"", l.""ChildID"", l.""ProgramID"", coalesce(v.prov, pay), l.""StartDate"", l.""StopDate"", l.""PaymentTypeID"", l.""RateTypeID"", l.""CareTimeID"",
+                v.t, 1, v.t, false, 1, false, false, false, v.pf, false, false, false, false
+            FROM ""tblAPLedger"" l, (VALUES " & values & ") v(d, n, prov, t, pf) WHERE l.""VoucherID"" = 7001 AND l.""ProviderID"" = {Prov};
+            END $$; SELECT max(""BatchID"") FROM ""tblAPLedger"" WHERE ""FamilyID"" = {Fam} AND ""VoucherID"" < 10")))
+    End Function
+
+    <Fact>
+    Public Sub J241_TwoProvidersInTwoBatchesPrintEachBatchOnceSortedByName()
+        ' This provider and a second, each paid 1,234.56 in each of two batches: sorted by provider name, each batch prints once
+        ' with both providers' 2,469.12.
+        Dim last = Batches("(0, 1, {Prov}, 1234.56, 0), (0, 2, NULL, 1234.56, 0), (1, 3, {Prov}, 1234.56, 0), (1, 4, NULL, 1234.56, 0)")
+        Dim file = Report("/Reports/VoucherReport/DisplayReport", $"DivisionID=0&SortBy=p,1&ReportFormat=1&BatchIDFrom={last - 1}&BatchIDTo={last}")
+        AssertPdf(file, "$2,469.12")
+        Assert.Equal(2, RegularExpressions.Regex.Matches(file, "\(Batch No:\)").Count)
+    End Sub
+
+    <Fact>
+    Public Sub J241_AFamilyPaidVoucherPrintsAsItsOwnPayeeSortedByName()
+        ' The provider paid 300.00 for the child and the family 150.00 in one batch, the family's line its own voucher (as
+        ' sinsAPLedger writes it): sorted by provider name, each payee prints its own block and total, in every layout.
+        Dim last = Batches("(0, 1, {Prov}, 300, 0), (0, 2, {Prov}, 150, 1)")
+        For Each layout In {1, 2, 3}
+            Dim file = Report("/Reports/VoucherReport/DisplayReport", $"DivisionID=0&SortBy=p,1&ReportFormat={layout}&BatchIDFrom={last}&BatchIDTo={last}")
+            For Each payee In {"$300.00|Payee {T}", "$150.00|Pat Fam{T}"}
+                Dim part = Fill(payee).Split("|"c)
+                Assert.Equal(part(0), RegularExpressions.Regex.Match(file, "\(([^()]*)\) Tj[^(]*\(" & part(1) & " Total:\)").Groups(1).Value)
+            Next
+        Next
+    End Sub
+
     <Fact>
     Public Sub J241_VoucherAndCheckLayoutsOfTheSystemOptions()
         Dim checks = "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"
