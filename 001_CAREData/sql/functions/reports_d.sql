@@ -1099,7 +1099,8 @@ LANGUAGE sql STABLE AS $$
         "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID", "criProviderTypeID",
         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
         "criVoucherDate") x
-    ORDER BY x."ProgramName", x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month", x."StartDate"
+    ORDER BY x."ProgramName", CASE WHEN "criSortBy" = 1 THEN x."Payee" END, x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month",
+             x."ScheduleID", x."ProgramID", x."CareTime", x."PaymentType", x."RateType", x."Rate", x."StartDate"
 $$;
 
 -- The pre-voucher's detail summary in the DradeRen layout (PreVoucherReportFormat 4, report format 2): the rows of
@@ -1122,7 +1123,8 @@ LANGUAGE sql STABLE AS $$
         "criMethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily", "criFixedPayments", "criOnHold", "criSortBy",
         "criVoucherDate") x
     JOIN "tblFamily" f ON f."FamilyID" = x."FamilyID"
-    ORDER BY x."ProgramName", x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month", x."StartDate"
+    ORDER BY x."ProgramName", CASE WHEN "criSortBy" = 1 THEN x."Payee" END, x."ProviderName", x."ChildName", x."ChildID", x."Year", x."Month",
+             x."ScheduleID", x."ProgramID", x."CareTime", x."PaymentType", x."RateType", x."Rate", x."StartDate"
 $$;
 
 -- The payment entry's pre-voucher in the GARNEVIA layout (PreVoucherTSReportFormat 2): the user's own queued payments
