@@ -483,4 +483,18 @@ Public Class ReportsATests
         ' Twelve months of 2026, less February's sheet already printed.
         Assert.Equal(11, CInt(count))
     End Sub
+
+    ''' <summary>ReportsCData.sql's world under the same tag beside ours: a second provider, family and child of the same
+    ''' names. Each report prints each group once, its name once a provider, family or sheet: the procedures give their
+    ''' rows in the order of their layouts' groups (before, the other provider's rows came between and a group began again).</summary>
+    <Theory>
+    <InlineData("AttendanceEnrollmentReport/DisplayReport", "StartDate|02/01/2026|StopDate|03/31/2026", "Provider {T} Total:", 2)>
+    <InlineData("AttendanceSheetReport/DisplayReport", "StartDate|03/01/2026|StopDate|04/30/2026|DueDate|05/05/2026", "Fam{T}, Pat", 4)>
+    <InlineData("FamilyFeeAdjustmentReport/PrintExceptionReport", "StartDate|01/01/2026|StopDate|06/30/2026", "Fam{T}, Pat", 2)>
+    <InlineData("ProviderPaymentRequestReport/DisplayReport", "StartYear|2026|StartMonth|1|StopYear|2026|StopMonth|6", "Provider {T}", 11)>
+    Public Sub J103_J108_J148_J212_TwoProvidersOfOneNamePrintEachGroupOnce(path As String, fields As String, text As String, count As Integer)
+        Sql(IO.File.ReadAllText(IO.Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsCData.sql")).Replace("__T__", T))
+        Dim pdf = Report("/Reports/" & path, {"DivisionID", "0"}.Concat(fields.Split("|"c)).ToArray())
+        Assert.Equal(count, Regex.Matches(pdf, "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)
+    End Sub
 End Class

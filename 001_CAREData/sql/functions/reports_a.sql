@@ -169,7 +169,7 @@ LANGUAGE sql STABLE AS $$
            count(*) OVER (PARTITION BY r."ProviderID", r."ClassroomID"), count(*) OVER (), "criStartDate", "criStopDate"
     FROM r JOIN "tblChild" c ON c."ChildID" = r."ChildID" JOIN "tblProvider" pr ON pr."ProviderID" = r."ProviderID"
     LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = r."ClassroomID" LEFT JOIN "tblProgram" p ON p."ProgramID" = r."ProgramID"
-    ORDER BY pr."ProviderName", cl."ClassName", c."LastName", c."FirstName"
+    ORDER BY 1, pr."ProviderName", 3, cl."ClassName", 5, 9, 8, 7, c."LastName", c."FirstName"
 $$;
 
 -- The ADA totals by program code (ADAComplianceReport's sub-report).
@@ -296,7 +296,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProviderNameStart", '') = '' OR upper(p."ProviderName") >= upper("criProviderNameStart"))
       AND (coalesce("criProviderNameStop", 'zzzzzz') = 'zzzzzz' OR upper(p."ProviderName") <= upper("criProviderNameStop"))
       AND t.total >= coalesce("criMinPaymentAmount", 0)
-    ORDER BY p."ProviderName"
+    ORDER BY 3, p."ProviderName", p."ProviderID"
 $$;
 
 -- The 1099 text export: one line per provider with the payer's and payee's numbers and the amount.
@@ -455,7 +455,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
       AND ("criFamilyTermFrom" IS NULL OR f."TermDate" >= "criFamilyTermFrom") AND ("criFamilyTermTo" IS NULL OR f."TermDate" <= "criFamilyTermTo")
       AND (coalesce("criLanguage", 2) = 2 OR f."Spanish" = ("criLanguage" = 1))
-    ORDER BY 1, f."PrimaryLastName", f."PrimaryFirstName", inv.idate
+    ORDER BY 2, 1, f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", inv.idate
 $$;
 
 -- A/R ledger transactions in the period.
@@ -491,7 +491,7 @@ LANGUAGE sql STABLE AS $$
       AND ("criQueueSubmissionStartDate" IS NULL OR l."QueueSubmissionDate" >= "criQueueSubmissionStartDate")
       AND ("criQueueSubmissionStopDate" IS NULL OR l."QueueSubmissionDate" <= "criQueueSubmissionStopDate")
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
-    ORDER BY CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE p."ProviderName" END, f."PrimaryLastName", f."PrimaryFirstName", l."InvoiceDate", l."LedgerID"
+    ORDER BY 2, 4, 3, CASE WHEN "criSortByProgram" = 1 THEN pg."ProgramName" ELSE p."ProviderName" END, l."InvoiceDate", l."LedgerID"
 $$;
 
 -- The payments among those transactions per program, by payment method (the sub-report's totals).
@@ -564,7 +564,7 @@ LANGUAGE sql STABLE AS $$
     FROM x JOIN "tblProvider" pr ON pr."ProviderID" = x."ProviderID" LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = x."ClassroomID"
     LEFT JOIN "tblProgram" p ON p."ProgramID" = x."ProgramID" LEFT JOIN "tlkpAbsenceType" t ON t."AbsenceTypeID" = x."AbsenceTypeID"
     WINDOW w AS (PARTITION BY x."ChildID", x."ProviderID")
-    ORDER BY pr."ProviderName", 9, x.cname, x.d
+    ORDER BY 8, x."ProgramID", pr."ProviderName", x."ProviderID", 5, x."ClassroomID", x.cname, 9, x."ChildID", x.d
 $$;
 
 -- Attendance exceptions: attended days of the children selected whose hours, weekly hours, variance from the
@@ -606,7 +606,7 @@ LANGUAGE sql STABLE AS $$
       AND x."Hours" - coalesce(x.sched, 0) BETWEEN coalesce("criDailyVarianceFrom", -24) AND coalesce("criDailyVarianceTo", 24)
       AND x.days BETWEEN coalesce("criAttendanceDaysFrom", 0) AND coalesce("criAttendanceDaysTo", 366)
       AND x.manual BETWEEN coalesce("criManualEntriesFrom", 0) AND coalesce("criManualEntriesTo", 366)
-    ORDER BY pr."ProviderName", c."LastName", c."FirstName", x.d
+    ORDER BY 5, 6, pr."ProviderName", x."ProviderID", c."LastName", c."FirstName", x.d
 $$;
 
 -- One child's attendance at a provider: each day's times in and out (current and archived attendance).
@@ -637,7 +637,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = a.cls
     WHERE (coalesce("criChildID", 0) = 0 OR a."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
       AND a."AttendanceDate" BETWEEN coalesce("criStartDate", '-infinity') AND coalesce("criStopDate", 'infinity')
-    ORDER BY p."ProviderName", a."AttendanceDate", a."TimeIn"
+    ORDER BY 2, a."AttendanceDate", p."ProviderName", a."TimeIn"
 $$;
 
 -- The attendance calendar that payment entry shows: each day of the period with the child's times or absence, and
@@ -710,7 +710,7 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criFamilyID", 0) = 0 OR x."FamilyID" = "criFamilyID") AND (coalesce("criChildID", 0) = 0 OR x."ChildID" = "criChildID")
     GROUP BY 1, 2, 3, x."FamilyID", x."ChildID", date_trunc('month', x.d)
     HAVING sum(x."Attended"::int) > 0
-    ORDER BY 2, 3, date_trunc('month', x.d)
+    ORDER BY 2, 3, x."FamilyID", x."ChildID", date_trunc('month', x.d)
 $$;
 
 -- Attendance sheets by batch (control number): each sheet with its child, the family's specialist and the status
@@ -733,7 +733,7 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criTimeSheetControlNumber", 0) = 0 OR t."ControlNumber" = "criTimeSheetControlNumber")
       AND (coalesce("criDivision", 0) = 0 OR f."DivisionID" = "criDivision") AND (coalesce("criUserID", 0) = 0 OR t."UserID" = "criUserID")
       AND t."DateCreated"::date BETWEEN coalesce("criStartRangeDate", '-infinity')::date AND coalesce("criEndRangeDate", 'infinity')::date
-    ORDER BY t."ControlNumber", c."LastName", c."FirstName"
+    ORDER BY t."ControlNumber", c."LastName", c."FirstName", c."ChildID"
 $$;
 
 -- Attendance sheets and their statuses (each status entry, or only each sheet's latest with CurrentStatus); status
@@ -776,7 +776,7 @@ LANGUAGE sql STABLE AS $$
       AND t."StartDate" <= coalesce("criServiceStopDate", 'infinity') AND t."StopDate" >= coalesce("criServiceStartDate", '-infinity')
       AND (NOT coalesce("criCurrentStatus", false) OR ts."TimeSheetTimeSheetStatusID" = (SELECT x."TimeSheetTimeSheetStatusID" FROM "tlnkTimeSheetTimeSheetStatus" x
                 WHERE x."TimeSheetID" = t."TimeSheetID" ORDER BY x."StatusDate" DESC, x."TimeSheetTimeSheetStatusID" DESC LIMIT 1))
-    ORDER BY 1, t."TimeSheetID", ts."StatusDate"
+    ORDER BY 1, p."ProviderName", p."ProviderID", c."LastName", c."FirstName", c."ChildID", t."StopDate", t."DateCreated", pg."ProgramName", t."TimeSheetID", ts."StatusDate"
 $$;
 
 -- The same status entries counted by status (the sub-report).
@@ -855,7 +855,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = r."TransactionTypeID" LEFT JOIN "tlkpPaymentMethod" m ON m."PaymentMethodID" = r."PaymentMethodID"
     LEFT JOIN "tblProgram" p ON p."ProgramID" = r."ProgramID" LEFT JOIN "tlkpUser" u ON u."UserID" = r."UserID"
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criUserID", 0) = 0 OR r."UserID" = "criUserID")
-    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProgramName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", r."TransactionDate"
+    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProgramName" ELSE f."PrimaryLastName" END, f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", r."TransactionDate"
 $$;
 
 -- The receipts that cannot post: applied to no invoice of the family, or more than the payment.
@@ -1547,7 +1547,8 @@ LANGUAGE sql STABLE AS $$
     CROSS JOIN generate_series(d."MonthStart", d."MonthStop", interval '1 day') g
     WHERE coalesce("criIncludePreviouslyPrintedTimesheets", false) OR coalesce("criReprint", false) OR d."TimeSheetID" IS NULL
        OR coalesce("criTimeSheetIDStart", 0) <> 0
-    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", c."LastName", c."FirstName", d."MonthStart", g
+    ORDER BY CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", p."ProviderName", p."ProviderID",
+             c."LastName", c."FirstName", d."TimeSheetID", d."ScheduleID", coalesce(pg."DisplayCode", pg."ProgramCode"), d."MonthStart", g
 $$;
 
 -- The agencies' own attendance sheets (the layouts that the TimeSheetReportFormat option picks) print the days of the

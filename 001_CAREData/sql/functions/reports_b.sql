@@ -107,7 +107,7 @@ LANGUAGE sql STABLE AS $$
           AND (coalesce("criClassroomID", 0) = 0 OR s."ClassroomID" = "criClassroomID")
           AND s."StartDate" <= coalesce("criStopDate", s."StartDate") AND coalesce(s."StopDate", "criStartDate") >= coalesce("criStartDate", s."StopDate")
           AND s."StartDate" < w + interval '5 days' AND coalesce(s."StopDate", w) >= w) x
-    ORDER BY 3, 1, 7, 4, 5
+    ORDER BY 3, 1, 4, 2, 7, 5
 $$;
 
 -- Families (FamilyTermStatus / TerminationStatus): 0 active, 1 terminated as of the effective date, 2 both.
@@ -249,7 +249,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
       AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
       AND ("criEffectiveDate" IS NULL OR ("criEffectiveDate" >= s."StartDate" AND "criEffectiveDate" <= coalesce(s."StopDate", "criEffectiveDate")))
-    ORDER BY 19, c."LastName", c."FirstName", s."StartDate"
+    ORDER BY 19, 17, f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", c."LastName", c."FirstName", c."ChildID", p."ProviderName", s."ScheduleID", s."StartDate"
 $$;
 
 -- J132: the emergency contacts of the child (the first of the list that the form posts), with the family's phones,
@@ -335,7 +335,7 @@ LANGUAGE sql STABLE AS $$
       AND ("criCompletionDateFrom" IS NULL OR t.done >= "criCompletionDateFrom") AND ("criCompletionDateTo" IS NULL OR t.done <= "criCompletionDateTo")
       AND ("criDueDateFrom" IS NULL OR t.due >= "criDueDateFrom") AND ("criDueDateTo" IS NULL OR t.due <= "criDueDateTo")
       AND ("criServiceDateFrom" IS NULL OR t.svc0 >= "criServiceDateFrom") AND ("criServiceDateTo" IS NULL OR t.svc0 <= "criServiceDateTo")
-    ORDER BY t.tyn, CASE WHEN "criSortOption" = 2 THEN to_char(t.due, 'YYYYMMDD') ELSE t.ln || ' ' || t.fn END, k."ComplianceTask"
+    ORDER BY t.ln, t.fn, t.sid, t.nm, t.subj, t.due, t.id, t.tyn, CASE WHEN "criSortOption" = 2 THEN to_char(t.due, 'YYYYMMDD') ELSE t.ln || ' ' || t.fn END, k."ComplianceTask"
 $$;
 
 -- J135: the children scheduled in the dates (at agency-owned centers with AgencyOwnedCenter 1) for the consent form.
@@ -514,7 +514,7 @@ LANGUAGE sql STABLE AS $$
       AND NOT EXISTS (SELECT 1 FROM "tblARLedger" l WHERE l."ChildID" = c."ChildID" AND NOT coalesce(l."Void", false) AND coalesce(l."Total", 0) > 0
                       AND l."StartDate" < m + interval '1 month' AND coalesce(l."StopDate", l."StartDate") >= m)
     GROUP BY c."ChildID", m, f."FamilyID"
-    ORDER BY 6, 2, 3
+    ORDER BY 4, 6, 5, 2, 3
 $$;
 
 -- J149: family fee charges of a child that overlap another charge of the same child: among the billed ledger
@@ -545,7 +545,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProviderID", 0) = 0 OR a."ProviderID" = "criProviderID")
       AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
       AND ("criStartDate" IS NULL OR a."StartDate" >= "criStartDate") AND ("criStopDate" IS NULL OR a."StartDate" <= "criStopDate")
-    ORDER BY 7, 6, 9, 8, 1
+    ORDER BY 5, 7, 6, 9, 8, 1
 $$;
 
 -- J141: enrollment activity of the dates from the schedules: children enrolled on the first day (beginning),
@@ -582,7 +582,7 @@ LANGUAGE sql STABLE AS $$
     FROM s JOIN "tblProvider" pr ON pr."ProviderID" = s."ProviderID"
     CROSS JOIN (SELECT "AgencyID", "AgencyName" FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
     GROUP BY a."AgencyID", a."AgencyName", 3, 4, 5
-    ORDER BY 4, 5
+    ORDER BY 2, 1, 4, 3, 5
 $$;
 
 -- The number of distinct values in a window from their dense_rank up and down: up + down - 1.
@@ -640,7 +640,7 @@ LANGUAGE sql STABLE AS $$
            "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ChildID"), dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ChildID" DESC)),
            "rptbDistinctCount"(dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ProviderName"), dense_rank() OVER (PARTITION BY r.grp ORDER BY r."ProviderName" DESC))
     FROM r
-    ORDER BY r.grp, 14, r."PrimaryLastName", r."FamilyID", r."LastName", r."FirstName"
+    ORDER BY r.grp, 14, 13, r."PrimaryLastName", r."FamilyID", r."LastName", r."FirstName"
 $$;
 
 -- J144: families referred (ST-101 date) in the dates: the days from referral to contact (the enhanced referral) and
@@ -680,7 +680,7 @@ LANGUAGE sql STABLE AS $$
     SELECT "criReferralDateFrom", "criReferralDateTo", t.tr, t.c24, t.c24a, t.i5, t.i5a, t.cp, t.ip, t.s1, t.s2, t.den, t.grp, t.grp,
            t.cd, t.rd, t.pn, (t.cd::date - t.rd::date), t.id, (t.id::date - t.cd::date), t.cd IS NULL, t.id IS NULL, t.grp, t."FamilyID", t.fname
     FROM t WHERE coalesce("criReportFormat", 2) <> 1 OR t.n = 1
-    ORDER BY t.grp, t.fname
+    ORDER BY t.grp, t.fname, t."FamilyID"
 $$;
 
 -- J127: the checks (tblCheck) with the payment lines (tblAPLedger, or the archive with DataSource 2) that they pay,
@@ -741,7 +741,7 @@ LANGUAGE sql STABLE AS $$
            (SELECT coalesce(sum(ctot), 0) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
            (SELECT count(*) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
            (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."Void")
-    FROM r ORDER BY r."CheckNumber", r."CheckID", r."StartDate"
+    FROM r ORDER BY r."BankAccountID", r."CheckNumber", r."CheckID", r."StartDate"
 $$;
 
 -- The check register export: one line a check.

@@ -60,7 +60,7 @@ LANGUAGE sql STABLE AS $$
         WHERE coalesce("criShowUsers", false)
           AND (coalesce("criInactive", 0) = 0 OR coalesce(u."Inactive", false) = ("criInactive" = 2))) x
     WHERE coalesce("criGroupID", 0) = 0 OR x."GroupID" = "criGroupID"
-    ORDER BY 2, 3, 4
+    ORDER BY 2, 1, 3, 4
 $$;
 
 -- Fixed payments in force in the month; Recurrence 1 is monthly, else once.
@@ -193,7 +193,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProviderID", 0) = 0 OR l."ProviderID" = "criProviderID") AND ("criUserID" IS NULL OR l."UserID" = "criUserID")
       AND ("criInvoiceDate" IS NULL OR l."InvoiceDate"::date = "criInvoiceDate"::date)
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
-    ORDER BY 1, 3, 5, l."StartDate"
+    ORDER BY 3, 1, 5, l."StartDate"
 $$;
 
 -- Family fee invoice lines by the child's classroom (the schedule the line bills), under the criteria. Void 1 keeps
@@ -254,7 +254,7 @@ LANGUAGE sql STABLE AS $$
     FROM "rptcFamilyFeeLines"("criDivisionID", "criFamilyID", "criStartDate", "criStopDate", "criChildID", "criProgramGroupID",
         "criProgramID", "criSpecialistID", "criProviderID", "criClassroomID", "criInvoiceIDStart", "criInvoiceIDStop", "criBatchIDStart",
         "criBatchIDStop", "criTransactionTypeID", "criVoid", "criInvoiceStartDate", "criInvoiceStopDate", "criPreviouslyBilled") x
-    ORDER BY 1, 2, 9, x."InvoiceID"
+    ORDER BY 3, 1, 2, 9, x."InvoiceID"
 $$;
 
 -- The marked lines of srptFamilyFeesByClassroom: every line billed for the same child, program and month, with the
@@ -279,7 +279,7 @@ LANGUAGE sql STABLE AS $$
     SELECT d."ProviderName", d."ClassName", d."ProgramCode", d."InvoiceID", d."InvoiceDate", d."FamilyID", d."ParentName", d."ChildID",
            d."ChildName", d."TransactionType", d."RateType", d."TransactionRate", d."TotalUnits", d."Total",
            (SELECT sum(x."Total") FROM x), CASE WHEN d.n > 1 THEN -d."Total" ELSE 0 END
-    FROM d ORDER BY d."ChildName", d."InvoiceID"
+    FROM d ORDER BY d."ParentName", d."ChildName", d."InvoiceID"
 $$;
 
 -- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
@@ -639,7 +639,7 @@ LANGUAGE sql STABLE AS $$
                                     bool_or(rc."Race" ILIKE '%black%')::int, bool_or(rc."Race" ILIKE '%hawaiian%')::int,
                                     bool_or(rc."Race" ILIKE '%white%' OR rc."Race" ILIKE '%caucasian%')::int] x
                        FROM "tlnkChildRace" cr JOIN "tlkpRace" rc ON rc."RaceID" = cr."RaceID" WHERE cr."ChildID" = e."ChildID") r ON true
-    ORDER BY e."ProviderName", e."ClassName", CASE WHEN "criSortBy" = 1 THEN e."LastName" || ', ' || e."FirstName" ELSE lpad(e."ChildID"::text, 10, '0') END
+    ORDER BY e."ProviderName", e."ProviderID", CASE WHEN "criReportFormat" = 1 THEN e.status END, e."ClassName", e."ClassroomID", CASE WHEN "criSortBy" = 1 THEN e."LastName" || ', ' || e."FirstName" ELSE lpad(e."ChildID"::text, 10, '0') END
 $$;
 
 -- The food program eligibility report's editable header: the sponsoring agency's name, kept as an option.
@@ -744,7 +744,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
       AND (coalesce("criWaivedFee", false) OR NOT coalesce(f."WaiveFee", false))
     GROUP BY f."FamilyID", c."ChildID", p."ProgramID"
-    ORDER BY p."ProgramName", 2, 4
+    ORDER BY p."ProgramName", 5, 2, 1, 4, 3
 $$;
 
 -- The projection's progress: spCalc writes the projection in one run, so the records written are the records done.

@@ -86,7 +86,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criClassroomID", 0) = 0 OR a."ClassroomID" = "criClassroomID")
       AND (coalesce("criAgencyOwnedCenter", 2) NOT IN (0, 1) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
     WINDOW m AS (PARTITION BY a."ChildID", a."ClassroomID", date_trunc('month', a."AttendanceDate"))
-    ORDER BY c."LastName", c."FirstName", a."AttendanceDate"
+    ORDER BY 12, 13, 8, 6, a."ClassroomID", a."ChildID", a."AttendanceDate"
 $$;
 
 -- Outstanding invoices: each month of the dates in which a child was scheduled with a provider and no payment
@@ -111,7 +111,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = x."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
       AND NOT EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ScheduleID" = x."ScheduleID" AND NOT l."Void"
                       AND l."StartDate" < m + interval '1 month' AND l."StopDate" >= m)
-    ORDER BY x."ProviderName", m, c."LastName"
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", x."FamilyID", x."ProviderName", m, c."LastName"
 $$;
 
 -- The provider payments (current ledger, or the archive for DataSource 2).
@@ -198,7 +198,7 @@ LANGUAGE sql STABLE AS $$
     JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID"
     JOIN "tblProgram" pr ON pr."ProgramID" = l."ProgramID"
     GROUP BY f."PrimaryLastName", f."PrimaryFirstName", f."PrimarySSN", l."FamilyID", l.m, l."ProgramID", pr."ProgramName"
-    ORDER BY pr."ProgramName", l.m, 1
+    ORDER BY pr."ProgramName", l."ProgramID", l.m, 1
 $$;
 
 -- Payment validation: each voucher's payment for a child set against what its rate and units calculate to
@@ -233,7 +233,7 @@ LANGUAGE sql STABLE AS $$
         GROUP BY l."ChildID", l."VoucherID", l."LedgerDate", u."FirstName", u."LastName", l."ProviderID", l."FamilyID", p."PayeeName",
                  p."ProviderName", p."ProviderAPID", c."LastName", c."FirstName") x
     WHERE abs(coalesce(x.pct, 100)) >= coalesce("criExcessPercentage", 0)
-    ORDER BY x."ProviderName", x."VoucherID"
+    ORDER BY x."ProviderName", x."ProviderID", x."LastName", x."FirstName", x."ChildID", x."VoucherID"
 $$;
 
 -- Provider listing by program: the children each provider served in a program over the dates.
@@ -717,7 +717,7 @@ LANGUAGE sql STABLE AS $$
                        WHERE d."ScheduleID" = sc."ScheduleID" AND NOT d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) rd ON true
     LEFT JOIN LATERAL (SELECT d."FullTimeRate", t."RateType" FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" t ON t."RateTypeID" = d."RateTypeID"
                        WHERE d."ScheduleID" = sc."ScheduleID" AND d."Evening" ORDER BY d."ScheduleDetailID" LIMIT 1) re ON true
-    ORDER BY p."ProviderName", c."LastName", c."FirstName", w."MonthStart", w.n
+    ORDER BY p."ProviderName", c."LastName", c."FirstName", w."ScheduleID", sc."StartDate", w."MonthStart", w.n
 $$;
 
 -- The number of payment requests (schedule months) the criteria select.
@@ -848,7 +848,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" x WHERE x."FamilyID" = f."FamilyID" AND x."SpecialistID" = "criSpecialistID"))
       AND (coalesce("criApplicationStatus", 0) NOT IN (1, 2) OR (fs."StatusStopDate" IS NULL) = ("criApplicationStatus" = 1))
       AND fs."StatusStartDate"::date BETWEEN coalesce("criApplicationDateFrom", '-infinity') AND coalesce("criApplicationDateTo", 'infinity')
-    ORDER BY 8, sp."LastName", fs."StatusStartDate"
+    ORDER BY 8, sp."LastName", 9, 2, fs."StatusStartDate"
 $$;
 
 -- Family income calculation sheet of an income record: each income of it (source, member, amount, method) with

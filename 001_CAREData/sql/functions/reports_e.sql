@@ -51,7 +51,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID"
     WHERE h."WaiveFee" AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
       AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkProgramGroupProgram" g WHERE g."ProgramID" = d."ProgramID" AND g."ProgramGroupID" = "criProgramGroupID"))
-    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName", s."StartDate"
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", 26, 25, c."LastName", c."FirstName", 22, 16, s."StartDate"
 $$;
 
 -- J219: the rates of the rate books (one, or all) in force in the dates.
@@ -472,7 +472,7 @@ CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProvider"("criReportDate" timest
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProviderName", "ProviderID", "ChildName", "StartDate"
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProviderName", "ProviderID", "VoucherID", "ProgramName", "ProgramID", "ChildName", "StartDate"
 $$;
 
 -- J240: the voucher history by family.
@@ -489,7 +489,7 @@ CREATE OR REPLACE FUNCTION "srptVoucherHistoryByFamily"("criReportDate" timestam
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "ChildName", "StartDate"
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "BatchID", "VoucherID", "ChildName", "StartDate"
 $$;
 
 -- J240: the voucher history by program.
@@ -506,7 +506,7 @@ CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProgram"("criReportDate" timesta
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProgramName", "ProviderName", "ChildName", "StartDate"
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProgramName", "ProgramID", "BatchID", "VoucherID", "ProviderName", "ChildName", "StartDate"
 $$;
 
 -- J240: the voucher history by payee.
@@ -523,7 +523,7 @@ CREATE OR REPLACE FUNCTION "srptVoucherHistoryByPayee"("criReportDate" timestamp
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "Payee", "ProviderID", "ChildName", "StartDate"
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "Payee", "VoucherID", "ProgramName", "ProgramID", "ProviderID", "ChildName", "StartDate"
 $$;
 
 -- J240: the voucher history by child and month.
@@ -540,7 +540,7 @@ CREATE OR REPLACE FUNCTION "srptVoucherHistoryByChildMonth"("criReportDate" time
     "criControlNumberStart" text DEFAULT NULL, "criControlNumberStop" text DEFAULT NULL, "criExcludeGarnishments" boolean DEFAULT false)
 RETURNS SETOF "rpteVoucherHistoryRow"
 LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ChildName", "ChildID", "ServiceYear", "ServiceMonth", "StartDate"
+    SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "ChildName", "ChildID", "ServiceYear", "ServiceMonth", "VoucherID", "StartDate"
 $$;
 
 -- J240: the voucher history by control number.
@@ -592,7 +592,7 @@ LANGUAGE sql STABLE AS $$
           AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
           AND s."StartDate" <= coalesce("criEffectiveDate", current_date) AND coalesce(s."StopDate", coalesce("criEffectiveDate", current_date)) >= coalesce("criEffectiveDate", current_date)
           AND ((d."RateTypeID" = 1 AND "criHourly") OR (d."RateTypeID" = 2 AND "criDaily") OR (d."RateTypeID" = 3 AND "criWeekly") OR (d."RateTypeID" = 4 AND "criMonthly"))) x
-    ORDER BY x.gname, x."LastName", x."FirstName", x."StartDate"
+    ORDER BY x.gname, x.gid, x."PrimaryLastName", x."PrimaryFirstName", x."FamilyID", x."LastName", x."FirstName", x."ChildID", x."ProviderName", x."ScheduleID", x."StartDate"
 $$;
 
 -- J224: the schedule lines of a division in force on the date whose rate is above the regional market rate (times its
@@ -622,7 +622,7 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criSpecialistID", 0) = 0 OR sp."SpecialistID" = "criSpecialistID")
       AND s."StartDate" <= coalesce("criEffectiveDate", current_date) AND coalesce(s."StopDate", coalesce("criEffectiveDate", current_date)) >= coalesce("criEffectiveDate", current_date)
       AND ("criCompareRates" <> 1 OR v."BaseRMR" IS NOT NULL)
-    ORDER BY p."ProviderName", c."LastName", c."FirstName"
+    ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", c."LastName", c."ChildID", p."ProviderName", p."ProviderID", c."FirstName"
 $$;
 
 -- J213: the provider payments (current, or archived for data source 2) of a division for the statistical export, one
@@ -785,7 +785,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criAgencyOwnedCenter", 0) NOT IN (1, 2) OR p."AgencyOwnedCenter" = ("criAgencyOwnedCenter" = 1))
       AND "rptbScheduleInProgram"(s."ScheduleID", "criProgramID", "criProgramGroupID") AND (coalesce("criGradeLevelID", 0) = 0 OR c."GradeLevelID" = "criGradeLevelID")
       AND ("criStopDate" IS NULL OR s."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(s."StopDate", "criStartDate") >= "criStartDate")
-    ORDER BY p."ProviderName", cl."ClassName", CASE WHEN "criSortChild" = 1 THEN c."LastName" || ', ' || c."FirstName" END, c."BirthDate", c."ChildID"
+    ORDER BY p."ProviderName", p."ProviderID", cl."ClassName", cl."ClassroomID", CASE WHEN "criSortChild" = 1 THEN c."LastName" || ', ' || c."FirstName" END, c."BirthDate", c."ChildID"
 $$;
 
 -- J225: the roster of the MimeNo layout (the same children).
@@ -847,7 +847,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
       AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
       AND ("criStopDate" IS NULL OR fs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(fs."StatusStopDate", "criStartDate") >= "criStartDate")
-    ORDER BY 7, CASE WHEN "criSortBy" = 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" END, fs."StatusStartDate"
+    ORDER BY 7, 8, 9, CASE WHEN "criSortBy" = 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" END, fs."StatusStartDate"
 $$;
 
 -- J233: the child statuses in force in the dates, as the family ones.
@@ -870,7 +870,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
       AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
       AND ("criStopDate" IS NULL OR cs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(cs."StatusStopDate", "criStartDate") >= "criStartDate")
-    ORDER BY 7, CASE WHEN "criSortBy" = 1 THEN c."LastName" || ', ' || c."FirstName" END, cs."StatusStartDate"
+    ORDER BY 7, 9, 10, 6, CASE WHEN "criSortBy" = 1 THEN c."LastName" || ', ' || c."FirstName" END, cs."StatusStartDate"
 $$;
 
 -- J233: the provider statuses in force in the dates, grouped by status.
@@ -888,7 +888,7 @@ LANGUAGE sql STABLE AS $$
     WHERE "rpteStatusPasses"(st."ProviderStatusID", st."ProviderStatusRedFlag", "criStatusID", "criRedFlagEntries")
       AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
       AND ("criStopDate" IS NULL OR ps."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(ps."StatusStopDate", "criStartDate") >= "criStartDate")
-    ORDER BY 8, CASE WHEN "criSortBy" = 1 THEN p."ProviderName" END, ps."StatusStartDate"
+    ORDER BY 8, 7, 6, CASE WHEN "criSortBy" = 1 THEN p."ProviderName" END, ps."StatusStartDate"
 $$;
 
 -- J233: the children with a child status in force in the dates and their schedules in the dates (the roster by status),
@@ -903,7 +903,7 @@ RETURNS TABLE ("FullTimeFee" numeric, "FullFeeRateRegular" numeric, "PartTimeFee
                "FullFeeRateVacation" numeric, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text, "PrivateFamily" integer,
                "FirstName" text, "LastName" text, "PrimaryFirstName" text, "PrimaryLastName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT ON (c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID")
+    SELECT * FROM (SELECT DISTINCT ON (c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID")
            d."FullTimeCoPay", d."FullFeeRate", d."PartTimeCoPay", NULL::text, s."StartDate", s."StopDate", c."ChildID", c."BirthDate", NULL::text,
            f."FamilyID", NULL::text, NULL::text, s."WeeklyHoursRegular", s."WeeklyHoursVacation", NULL::text, f."SSNConsent", NULL::numeric,
            p."ProviderID", p."ProviderName", cl."ClassroomID", cl."ClassName", CASE WHEN dd."FullFee" THEN 1 ELSE 0 END, c."FirstName", c."LastName", f."PrimaryFirstName",
@@ -924,7 +924,8 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criSpecialistID", '') = '' OR sp."SpecialistID"::text = ANY (string_to_array(replace("criSpecialistID", ' ', ''), ',')))
       AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID")
       AND ("criStopDate" IS NULL OR cs."StatusStartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(cs."StatusStopDate", "criStartDate") >= "criStartDate")
-    ORDER BY c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID"
+    ORDER BY c."LastName", c."FirstName", c."ChildID", s."StartDate", s."ScheduleID") r
+    ORDER BY 19, 18, 21, 20, 22, 24, 23, 7, 5
 $$;
 
 -- J215: a yes/no criterion (1 yes, 0 no, else either) on a flag.
@@ -1078,7 +1079,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criClassroomID", 0) = 0 OR cl."ClassroomID" = "criClassroomID")
       AND ("criStopDate" IS NULL OR coalesce(t."StartDate", "criStopDate") <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(t."StopDate", "criStartDate") >= "criStartDate")
-    ORDER BY p."ProviderName", cl."ClassName", t."LastName", t."FirstName"
+    ORDER BY 3, p."ProviderName", 4, 5, cl."ClassName", t."LastName", t."FirstName"
 $$;
 
 -- J228: a line a child and calendar day of the dates (weekends left out when asked) for the children scheduled at the
@@ -1115,7 +1116,7 @@ LANGUAGE sql STABLE AS $$
            extract(year FROM x.d)::int, extract(month FROM x.d)::int, (x.s)."ScheduleID", trim(to_char(x.d, 'Month')), (x.s)."PayFamily",
            (x.s)."IncludeInFamilyFee", (x.f)."PrimaryFirstName" || ' ' || (x.f)."PrimaryLastName", (x.f)."FamilyID", (x.c)."LastName" || ', ' || (x.c)."FirstName"
     FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
-    ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
+    ORDER BY 3, 4, 5, 6, 7, 8, 9, 10, 11, x.d
 $$;
 
 -- J228: the sign-in sheet of the PRINOVIK layout: the standard lines with the agency, provider and family's addresses
@@ -1140,7 +1141,7 @@ LANGUAGE sql STABLE AS $$
     FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL "rptbSpecialist"((x.f)."FamilyID") sp ON true
-    ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
+    ORDER BY 4, 5, 6, 7, 8, 9, 10, 11, 12, x.d
 $$;
 
 -- J228: the sign-in sheet of the LANDALIA layout (a line a child and day, weekends included).
@@ -1228,7 +1229,7 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criSpecialistID", 0) = 0 OR r."SpecialistID" = "criSpecialistID")
       AND (coalesce("criDivisionID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblSchedule" x JOIN "tblChild" c ON c."ChildID" = x."ChildID"
                                                       JOIN "tblFamily" f ON f."FamilyID" = c."FamilyID" WHERE x."ProviderID" = p."ProviderID" AND f."DivisionID" = "criDivisionID"))
-    ORDER BY p."ProviderName", r."DueDate"
+    ORDER BY 7, 6, 5, p."ProviderName", r."DueDate"
 $$;
 
 -- J222: the dashboard's family reminders: those not completed of the specialists the user is linked to, due within each
@@ -1330,7 +1331,7 @@ LANGUAGE sql STABLE AS $$
     FROM "rpteFundingSourceTransfer"("criDivisionID", "criDataSource", "criProviderID", "criTransferFrom", "criTransferTo", "criFamilyID", "criChildID",
                                      "criExportStart", "criExportStop", "criServiceStart", "criServiceStop") x
     WHERE ("criVoucherFrom" IS NULL OR x."VoucherID" >= "criVoucherFrom") AND ("criVoucherTo" IS NULL OR x."VoucherID" <= "criVoucherTo")
-    ORDER BY x."VoucherID", x."ParentName", x."ChildID"
+    ORDER BY x."ProgramID", x."VoucherID", x."ParentName", x."ChildID"
 $$;
 
 -- J241: the voucher lines (the provider payment history's ledger rows, "ppLedger") with their provider, family, child and
@@ -1698,7 +1699,7 @@ LANGUAGE sql STABLE AS $$
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
       AND ("criStopDate" IS NULL OR i."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR coalesce(i."StopDate", "criStartDate") >= "criStartDate")
       AND (upper(i."ParticipantLastName") IS DISTINCT FROM upper(f."PrimaryLastName") OR upper(i."ParticipantFirstName") IS DISTINCT FROM upper(f."PrimaryFirstName"))
-    ORDER BY 4, 3
+    ORDER BY 1, 4, 3
 $$;
 
 -- J232: the monthly activity of the imported rows with an OA description whose service falls in the dates.
