@@ -1005,7 +1005,7 @@ LANGUAGE sql STABLE AS $$
     FROM l JOIN "tblChild" c ON c."ChildID" = l."ChildID"
     WHERE coalesce("criBoxes", '') = '' OR "criBoxes" LIKE '%,' || l.box || ',%'
     GROUP BY l.box, l."FamilyID", l."PrimaryLastName", l."PrimaryFirstName", l."ChildID", l."ProgramID"
-    ORDER BY l.box, 7, 9
+    ORDER BY l.box, 12, 7, 9
 $$;
 
 -- The CalWORKs caseload report: per stage the children served in the month, the new ones (no payment in the twelve

@@ -550,7 +550,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProgramGroupID", 0) = 0 OR EXISTS (SELECT 1 FROM "tblScheduleDetail" sd JOIN "tblProgram" p ON p."ProgramID" = sd."ProgramID"
            WHERE sd."ScheduleID" = s."ScheduleID" AND p."ProgramGroupID" = "criProgramGroupID"))
     ORDER BY CASE "criSortOption" WHEN 2 THEN to_char(f."CertStopDate", 'YYYYMMDD') WHEN 3 THEN upper(coalesce(pr."ProviderName", '')) ELSE '' END,
-             upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."FamilyID", 20
+             upper(f."PrimaryLastName" || f."PrimaryFirstName"), f."FamilyID", 20, 19, 26, 22
 $$;
 
 -- The intake form of a family at a provider: one row per child of the family (numbered, two to a section), with the

@@ -70,7 +70,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = r."RateTypeID"
     WHERE (coalesce("criRateBookID", 0) = 0 OR b."RateBookID" = "criRateBookID")
       AND ("criStartDate" IS NULL OR r."EffectiveDate" >= "criStartDate") AND ("criStopDate" IS NULL OR r."EffectiveDate" <= "criStopDate")
-    ORDER BY b."RateBookName", dd."RateBookDetailDescription", r."EffectiveDate", r."StartAge"
+    ORDER BY b."RateBookName", dd."RateBookDetailDescription", r."EffectiveDate", 11, r."StartAge"
 $$;
 
 -- J221: the regional market rates of a description in force on the date (the latest effective date not after it).
@@ -197,7 +197,7 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
       AND ("criStopDate" IS NULL OR w."StartDate" <= "criStopDate") AND ("criStartDate" IS NULL OR w."StopDate" >= "criStartDate")
       AND (coalesce("criWaivedDelinquentFee", 0) = 0 OR w."WaivedDelinquentFee" = "criWaivedDelinquentFee")
-    ORDER BY p."ProviderName", c."LastName", c."FirstName", w."StartDate"
+    ORDER BY 10, p."ProviderName", c."LastName", c."FirstName", w."StartDate"
 $$;
 
 -- J236: a provider's Trustline letter lines, shared by the three Trustline reports. ProviderInactive 1 keeps the denied
