@@ -1567,8 +1567,9 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce(kid, 0) = 0 OR c."ChildID" = kid)
 $$;
 
--- The family certificates (all children of a family together, or one a child and provider). SortOption 1 by
--- specialist, 2 by program, 3 by parent; else by provider (location) then child.
+-- The family certificates (all children of a family together, or one a child and provider (ReportFormat 2)), in the
+-- order of their layouts' groups; within them SortOption 1 by specialist, 2 by program, 3 by parent; else by provider
+-- (location) then child.
 CREATE OR REPLACE FUNCTION "srptCertificate_Family"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
     "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
@@ -1576,7 +1577,10 @@ CREATE OR REPLACE FUNCTION "srptCertificate_Family"("criEffectiveDate" timestamp
 RETURNS SETOF "rptbCertificateLine"
 LANGUAGE sql STABLE AS $$
     SELECT * FROM "rptbCertificateLines"("criEffectiveDate", "criDivisionID", "criFamilyID", "criProviderID", "criChildID", "criCertificateID") x
-    ORDER BY CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
+    ORDER BY x."SpecialistLastNameSort", x."SpecialistFirstNameSort", x."ProgramSort", CASE WHEN "criReportFormat" = 2 THEN NULL ELSE x."ParentLastNameSort" END,
+             x."ProviderPayeeName", x."ProviderID", x."ParentLastNameSort", CASE WHEN "criReportFormat" = 2 THEN x."LastName" END,
+             CASE WHEN "criReportFormat" = 2 THEN x."FirstName" END, CASE WHEN "criReportFormat" = 2 THEN NULL ELSE x."GroupID" END, x."ScheduleType",
+             CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
              x."ParentLastName", x."FamilyID", x."ProviderID", x."LastName", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 

@@ -2169,6 +2169,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+-- Rows in the order of the layouts' groups (ReportFormat 2 a child's certificate, else all children of the family).
 DROP FUNCTION IF EXISTS "srptCertificate_Family_Dratarex"(double precision, double precision, double precision, double precision, timestamp, double precision,
     double precision, double precision, double precision, double precision, double precision);
 CREATE OR REPLACE FUNCTION "srptCertificate_Family_Dratarex"("criCertificateID" double precision DEFAULT 0, "criChildID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
@@ -2212,7 +2213,9 @@ LANGUAGE sql STABLE AS $$
     CROSS JOIN LATERAL generate_series(1, greatest(1, (SELECT max(d."N") FROM "rptdScheduleDays"((b.n)."ScheduleID") d))) i
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" AND d."N" = i) r ON true
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" AND d."N" = i) v ON true
-    ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
+    ORDER BY 31, 32, 33, 34, 35, CASE WHEN "criReportFormat" = 2 THEN (b.n)."ChildLastName" END, CASE WHEN "criReportFormat" = 2 THEN (b.n)."ChildFirstName" END,
+             CASE WHEN "criReportFormat" = 2 THEN (b.n)."FamilyID" END, (b.n)."ProviderID", (b.n)."ProgramName", (b.n)."FamilyID", (b.n)."ProviderName",
+             (b.n)."ChildName", (b.n)."ScheduleID", i
 $$;
 
 -- The columns of the certificate layout of format 6 (certificate type 6 and 12, and the family certificate of format 4).
