@@ -1572,8 +1572,18 @@ DO $$ DECLARE n text; BEGIN
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0,
     "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
-RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT * FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") x WHERE %s $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN')
-            THEN 'x."CalendarDate" = date_trunc(''month'', x."CalendarDate")' ELSE 'true' END);
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") r) t WHERE %s ORDER BY %s t.n $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN')
+            THEN '(r)."CalendarDate" = date_trunc(''month'', (r)."CalendarDate")' ELSE 'true' END,
+            -- each layout's groups, outermost first, then the default sheet's own order
+            CASE WHEN n IN ('srptTimeSheet_Beanstalk', 'srptTimeSheet_PELRELIA', 'srptTimeSheet_WelvorixCollege', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_TALREVAN')
+                THEN '(r)."TimeSheetID",'
+                WHEN n = 'srptTimeSheet_GARBEMEX_DORROVO' THEN '(r)."TimeSheetID", (r)."ChildID", (r)."ProviderID", (r)."ProgramID",'
+                WHEN n = 'srptTimeSheet_ELRATIA' THEN '(r)."SortByLastName", (r)."SortByFirstName", (r)."ProviderName", (r)."ProviderID", (r)."ChildID", (r)."ProgramID",'
+                WHEN n IN ('srptTimeSheet_4CsRenroRio_CenterBased', 'srptTimeSheet_ZenvoTra', 'srptTimeSheet_GARLAVIO', 'srptTimeSheet_TALNOZO', 'srptTimeSheet_VALSATRO')
+                THEN '(r)."SortByLastName", (r)."SortByFirstName", (r)."ProviderName", (r)."ProviderID", (r)."ChildLastName", (r)."ChildFirstName", (r)."ScheduleID", '
+                     || CASE n WHEN 'srptTimeSheet_GARLAVIO' THEN '(r)."ProgramDisplay", ' WHEN 'srptTimeSheet_TALNOZO' THEN '' ELSE '(r)."ProgramName", ' END
+                     || CASE WHEN n = 'srptTimeSheet_VALSATRO' THEN '(r)."Year", (r)."StartDate",' ELSE '(r)."ScheduleYear", (r)."ScheduleMonth",' END
+                ELSE '' END);
     END LOOP;
 END $$;
 
@@ -1654,15 +1664,19 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_CCC"("criDivisionID" integer DEFAULT 0
     "criDateTo" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
     "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
 RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rptaClassroomDays"("criDateFrom", "criDateTo", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
-                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+    -- the layout's groups (the day outermost), then the classroom days' own order
+    SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "rptaClassroomDays"("criDateFrom", "criDateTo", "criDivisionID", "criProviderID", "criClassroomID",
+                         "criPrintAddress", "criBasedFamilySpecialist" <> 0, "criAgencyID") r) t
+    ORDER BY (r)."CalendarDate", (r)."ProviderName", (r)."ProviderID", (r)."ClassName", (r)."ClassroomID", t.n
 $$;
 CREATE OR REPLACE FUNCTION "srptTimeSheet_GARMEZA"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criProviderID" integer DEFAULT 0, "criClassroomID" integer DEFAULT 0, "criPrintAddress" integer DEFAULT 1,
     "criBasedFamilySpecialist" integer DEFAULT 0, "criAgencyID" integer DEFAULT 1)
 RETURNS SETOF "rptaClassroomDay" LANGUAGE sql STABLE AS $$
-    SELECT * FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID", "criPrintAddress",
-                                      "criBasedFamilySpecialist" <> 0, "criAgencyID")
+    -- the layout's groups (the day outermost), then the classroom days' own order
+    SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "rptaClassroomDays"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criClassroomID",
+                         "criPrintAddress", "criBasedFamilySpecialist" <> 0, "criAgencyID") r) t
+    ORDER BY (r)."CalendarDate", (r)."ProviderID", (r)."ClassroomID", t.n
 $$;
 -- A classroom's weekly sheet: each child's week (Monday to Friday, dates as text) with its scheduled times each day.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Welvorix_Weekly"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
