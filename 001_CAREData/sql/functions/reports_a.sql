@@ -1695,7 +1695,7 @@ LANGUAGE sql STABLE AS $$
            max(d."StopTime") FILTER (WHERE dow = 2), min(d."StartTime") FILTER (WHERE dow = 3), max(d."StopTime") FILTER (WHERE dow = 3),
            min(d."StartTime") FILTER (WHERE dow = 4), max(d."StopTime") FILTER (WHERE dow = 4), min(d."StartTime") FILTER (WHERE dow = 5),
            max(d."StopTime") FILTER (WHERE dow = 5)
-    FROM d WHERE d.dow <= 5 GROUP BY d."ProviderID", d."ClassroomID", d."ChildID", d.w ORDER BY 2, 4, d.w, 6
+    FROM d WHERE d.dow <= 5 GROUP BY d."ProviderID", d."ClassroomID", d."ChildID", d.w ORDER BY 2, 1, d.w, 4, 6
 $$;
 
 -- The attendance sheets as a text export: one row per sheet (each value goes on a line of its own), from the sheets that
