@@ -1568,8 +1568,8 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- The family certificates (all children of a family together, or one a child and provider (ReportFormat 2)), in the
--- order of their layouts' groups; within them SortOption 1 by specialist, 2 by program, 3 by parent; else by provider
--- (location) then child.
+-- order of their layouts' groups, which nest every sort column (specialist, program, parent, payee), so SortOption
+-- orders nothing beyond them; then parent, family, provider, child.
 CREATE OR REPLACE FUNCTION "srptCertificate_Family"("criEffectiveDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL,
     "criUserID" double precision DEFAULT NULL, "criPrintAddress" double precision DEFAULT NULL, "criSortOption" double precision DEFAULT NULL,
@@ -1580,7 +1580,6 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."SpecialistLastNameSort", x."SpecialistFirstNameSort", x."ProgramSort", CASE WHEN "criReportFormat" = 2 THEN NULL ELSE x."ParentLastNameSort" END,
              x."ProviderPayeeName", x."ProviderID", x."ParentLastNameSort", CASE WHEN "criReportFormat" = 2 THEN x."LastName" END,
              CASE WHEN "criReportFormat" = 2 THEN x."FirstName" END, CASE WHEN "criReportFormat" = 2 THEN NULL ELSE x."GroupID" END, x."ScheduleType",
-             CASE "criSortOption" WHEN 1 THEN x."SpecialistLastNameSort" WHEN 2 THEN x."ProgramSort" WHEN 3 THEN x."ParentLastNameSort" ELSE x."ProviderPayeeName" END,
              x."ParentLastName", x."FamilyID", x."ProviderID", x."LastName", x."ChildID", x."ScheduleID", x."ScheduleDetailID"
 $$;
 
