@@ -331,19 +331,18 @@ Public Class ReportsATests
     <Fact>
     Public Sub J108_TheClassroomSheetsPrintEachDayOnce()
         ' A second classroom of the provider with Kid's schedule on 30 and 31 December: CCC's layout nests the day outermost.
-        Dim before = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'")
         Dim room = Sql("INSERT INTO ""tblClassroom"" (""ProviderID"", ""ClassName"", ""MentalHealthCare"") VALUES (" & Prov & ", 'Room " & T & " b', false) RETURNING ""ClassroomID""")
         Sql("INSERT INTO ""tblSchedule"" SELECT (jsonb_populate_record(s, jsonb_build_object('ScheduleID', (SELECT max(""ScheduleID"") + 1 FROM ""tblSchedule""), 'ClassroomID', " & room.ToString() &
             ", 'StartDate', '2026-12-30', 'StopDate', '2026-12-31'))).* FROM ""tblSchedule"" s WHERE ""ScheduleID"" = " & Sch)
         Try
-            Sql("DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '2')")
-            Dim text = Texts(Report("/Reports/AttendanceSheetReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "12/30/2026",
-                                    "StopDate", "12/31/2026", "TALREVANFormat", "18"))
-            Assert.True(text.LastIndexOf("12/30/2026") < text.IndexOf("12/31/2026"), text)
+            ChildProviderData.WithOption("TimeSheetReportFormat", "2",
+                Sub()
+                    Dim text = Texts(Report("/Reports/AttendanceSheetReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "12/30/2026",
+                                            "StopDate", "12/31/2026", "TALREVANFormat", "18"))
+                    Assert.True(text.LastIndexOf("12/30/2026") < text.IndexOf("12/31/2026"), text)
+                End Sub)
         Finally
-            Sql("DELETE FROM ""tblSchedule"" WHERE ""ClassroomID"" = " & room.ToString() & "; DELETE FROM ""tblClassroom"" WHERE ""ClassroomID"" = " & room.ToString() &
-                "; DELETE FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'" &
-                If(before Is Nothing, "", "; INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES ('TimeSheetReportFormat', '" & before.ToString() & "')"))
+            Sql("DELETE FROM ""tblSchedule"" WHERE ""ClassroomID"" = " & room.ToString() & "; DELETE FROM ""tblClassroom"" WHERE ""ClassroomID"" = " & room.ToString())
         End Try
     End Sub
 
