@@ -107,6 +107,10 @@ Public Class PaymentScreenTests
         Dim line = Site.GetPage(newLine & $"?View=0&ChildID={c.Child}&ProviderID={c.Provider}&{October}")
         Assert.DoesNotContain("<html", line)
         Assert.Contains("""Kind"":""ValidateCurrency"",""Field"":""Rate""", Attribute(line, "data-rules=""([^""]*)"""))
+        ' The dates are asked of the chosen schedule only: an empty choice leaves them as typed.
+        For Each field In {"StartDate", "StopDate"}
+            Assert.Matches($"name=""{field}""[^>]*data-fill=""[^""]*PopulateStartAndStopDate""[^>]*data-when=""ScheduleID""", line)
+        Next
         ' A full-time day at 75 is over the RMR of 45 (or, where another row's age bracket comes first, no RMR is found): the check refuses
         ' it with the controller's message.
         Dim rmr = Attribute(Attribute(line, "data-checks=""([^""]*)"""), """url"":""([^""]*ValidateRMR)""")

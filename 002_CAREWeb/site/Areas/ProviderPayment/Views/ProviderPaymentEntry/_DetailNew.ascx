@@ -8,8 +8,8 @@
    Dim ask = Function(action As String, fields As String, key As String, more As String) String.Format("data-fill=""{0}"" data-on=""{1}""{2}{3}", Url.Action(action), fields, If(key Is Nothing, "", " data-key=""" & key & """"), more) %>
 <form data-call method="post" action="<%= If(editing, Url.Action("UpdateDetail", New With {.id = Model.ID}), Url.Action("CreateDetail")) %>" <% Html.RenderPartial("_FormRules") %> data-checks="<%= Html.AttributeEncode(Newtonsoft.Json.JsonConvert.SerializeObject(checks)) %>">
     <input type="hidden" name="ChildID" value="<%= Model.ChildID %>" /><input type="hidden" name="ProviderID" value="<%= Model.ProviderID %>" />
-    <label>Start date <input type="text" name="StartDate" value="<%= Model.StartDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StartDate", "") %> /></label>
-    <label>Stop date <input type="text" name="StopDate" value="<%= Model.StopDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StopDate", "") %> /></label>
+    <label>Start date <input type="text" name="StartDate" value="<%= Model.StartDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StartDate", " data-when=""ScheduleID""") %> /></label>
+    <label>Stop date <input type="text" name="StopDate" value="<%= Model.StopDate.ToShortDateString() %>" <%= ask("PopulateStartAndStopDate", "ScheduleID", "StopDate", " data-when=""ScheduleID""") %> /></label>
     <label>Program <select name="ProgramID"><%= options(If(ViewData("Programs"), New List(Of CAREData.Program)), Model.ProgramID) %></select></label>
     <label>Schedule <%= Html.DropDownList("ScheduleID", CType(ViewData("Schedules_Display"), IEnumerable(Of SelectListItem)), "", New With {.data_fill = Url.Action("PopulateSchedule"), .data_on = "StartDate StopDate", .data_key = "schedList"}) %></label>
     <label>Schedule detail <%= Html.DropDownList("ScheduleDetailID", CType(ViewData("ScheduleDetails_Display"), IEnumerable(Of SelectListItem)), "", New With {.data_fill = Url.Action("PopulateScheduleDetailList"), .data_on = "ScheduleID"}) %></label>
