@@ -393,6 +393,20 @@ Public Class ReportsDTests
         Assert.Matches("(?s)" & pattern.Replace("{T}", T), texts)
     End Sub
 
+    <Theory>
+    <InlineData("0")>
+    <InlineData("1")>
+    Public Sub J194_MonthFooterCountsThatMonthsProviders(format As String)
+        ' Provider {T}b is paid only April's voucher, in our program: March's footer counts one provider, April's two.
+        Sql("INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(x, jsonb_build_object('ProviderID', (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""), " &
+            "'ProviderName', 'Provider " & T & "b'))).* FROM ""tblProvider"" x WHERE ""ProviderID"" = " & Prov & "; " &
+            "INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(x, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") + 1 FROM ""tblAPLedger""), " &
+            "'ProviderID', (SELECT max(""ProviderID"") FROM ""tblProvider"")))).* FROM ""tblAPLedger"" x WHERE ""ProviderID"" = " & Prov & " AND ""VoucherID"" = 7002")
+        Assert.Matches("(?s)March 2026 Month of Payment: 1 Number of Providers: 1234.5600 Provider Total:.*April 2026 Month of Payment: 2 Number of Providers: 1100.0000 Provider Total:",
+                       ReportsATests.Texts(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
+                                                  "&DivisionID=0&ProgramID={G}&VoucherStartDate=03/01/2026&VoucherStopDate=04/30/2026")))
+    End Sub
+
     <Fact>
     Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
         ' The division's header is opened from the report's page and saved with its form.

@@ -1203,7 +1203,7 @@ LANGUAGE sql STABLE AS $$
     SELECT a."AgencyName", p."ProviderID", p."ProviderName", coalesce(p."PayeeName", p."ProviderName"), p."ProviderAPID",
            concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"), to_char(v.m, 'FMMonth YYYY'),
            row_number() OVER (PARTITION BY p."ProviderID", v.m ORDER BY pr."ProgramName"), coalesce(pr."GLNumber", pr."ProgramName"), sum(v.t),
-           (SELECT count(DISTINCT y.prov) FROM v y)
+           (SELECT count(DISTINCT y.prov) FROM v y WHERE y.m = v.m)
     FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
     LEFT JOIN "tblProgram" pr ON pr."ProgramID" = v.prog
@@ -1335,7 +1335,7 @@ LANGUAGE sql STABLE AS $$
            concat_ws(' - ', pt."ProviderType", p."ProviderID"::text), min(v."MethodOfPayment"),
            (SELECT string_agg(DISTINCT pr."ProgramName", ', ') FROM v y JOIN "tblProgram" pr ON pr."ProgramID" = (y.l)."ProgramID"
             WHERE (y.l)."ProviderID" = p."ProviderID" AND y.m = v.m),
-           count(DISTINCT (v.l)."ChildID"), sum((v.l)."Total" + v."Fee"), sum(v."Fee"), sum((v.l)."Total"), (SELECT count(DISTINCT (y.l)."ProviderID") FROM v y)
+           count(DISTINCT (v.l)."ChildID"), sum((v.l)."Total" + v."Fee"), sum(v."Fee"), sum((v.l)."Total"), (SELECT count(DISTINCT (y.l)."ProviderID") FROM v y WHERE y.m = v.m)
     FROM v JOIN "tblProvider" p ON p."ProviderID" = (v.l)."ProviderID"
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
