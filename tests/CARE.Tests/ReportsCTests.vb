@@ -192,7 +192,12 @@ Public Class ReportsCTests
         ' Scheduled 8:00 to 16:00: counted in the half hours from 8:00 through 15:30 of each weekday.
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                           "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
-        AssertPdf(file, "Monday", "Tuesday", "Room " & T, "Kid" & T & ", Kim")
+        AssertPdf(file, "Monday 03/02/2026", "Tuesday 03/03/2026", "Room " & T, "Kid" & T & ", Kim")
+        ' The rows are children (TypeID 0): the child headings and the classroom footer (its texts in the order drawn).
+        Dim texts = ReportsATests.Texts(file)
+        Assert.Contains("Children Child Name ", texts)
+        Assert.Contains("Maximum Enrollment 12 Children Enrolled Difference 1 11", texts)
+        Assert.DoesNotContain("Teachers Available", texts)
         Assert.Equal(16, Sql("SELECT ""_800"" + ""_830"" + ""_900"" + ""_930"" + ""_1000"" + ""_1030"" + ""_1100"" + ""_1130"" + ""_1200"" + ""_1230"" + ""_1300"" + ""_1330"" + ""_1400"" + ""_1430"" + ""_1500"" + ""_1530"" " &
                                  "FROM ""srptHourlyChildCount_Default""(1, " & Prov & ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
     End Sub
@@ -213,8 +218,8 @@ Public Class ReportsCTests
             "AND d.""ScheduleID"" = s.""ScheduleID"" AND s.""ChildID"" = " & Kid & " AND dd.""DayID"" IN (3, 5)")
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                           "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
-        AssertPdf(file, "Monday", "Kid" & T & ", Kim")
-        Assert.DoesNotContain("(Tuesday)", file)
+        AssertPdf(file, "Monday 03/02/2026", "Kid" & T & ", Kim")
+        Assert.DoesNotContain("(Tuesday 03/03/2026)", file)
     End Sub
 
     <Fact>
@@ -236,8 +241,24 @@ Public Class ReportsCTests
             "INSERT INTO ""tlnkScheduleDetailDay"" (""ScheduleDetailID"", ""DayID"") SELECT d2, dd.""DayID"" FROM ""tlnkScheduleDetailDay"" dd JOIN ""tblScheduleDetail"" d ON d.""ScheduleDetailID"" = dd.""ScheduleDetailID"" WHERE d.""ScheduleID"" = s; END $$")
         Dim texts = ReportsATests.Texts(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", "", "AgencyOwnedCenter", "1",
                                                "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0"))
-        Assert.Matches("Monday HOURLY COUNT OF CHILDREN Provider " & T & " .*Monday HOURLY COUNT OF CHILDREN Provider " & T & "b .*Tuesday HOURLY COUNT OF CHILDREN Provider " & T & " ", texts)
-        Assert.DoesNotMatch("Tuesday HOURLY.*Monday HOURLY", texts)
+        Assert.Matches("Monday 03/02/2026 HOURLY COUNT OF CHILDREN Provider " & T & " .*Monday 03/02/2026 HOURLY COUNT OF CHILDREN Provider " & T & "b .*Tuesday 03/03/2026 HOURLY COUNT OF CHILDREN Provider " & T & " ", texts)
+        Assert.DoesNotMatch("Tuesday \S+ HOURLY.*Monday \S+ HOURLY", texts)
+    End Sub
+
+    <Fact>
+    Public Sub J179_TwoWeeksPrintEachDateAlone()
+        ' Each day prints its date: the standard layout's two Mondays, and the SelvaVex summary (option 2, ReportFormat 1)
+        ' a page for each date in turn, each with our one child against the capacity of 12.
+        Dim fields = {"DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/13/2026", "SortBy", "0", "ReportFormat"}
+        AssertPdf(Report("/Reports/HourlyChildCountReport/DisplayReport", fields.Concat({"0"}).ToArray()), "Monday 03/02/2026", "Monday 03/09/2026")
+        Dim pages = RegularExpressions.Regex.Split(ReportsATests.Texts(WithOption("HourlyChildCountFormat", "2",
+            Function() Report("/Reports/HourlyChildCountReport/DisplayReport", fields.Concat({"1"}).ToArray()))), "Page \d+ of \d+").Where(Function(p) p.Contains("Slots Available")).ToArray()
+        Assert.Equal(10, pages.Length)
+        For i = 0 To 9
+            Assert.Contains(New Date(2026, 3, 2).AddDays((i \ 5) * 7 + i Mod 5).ToString("dddd MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture), pages(i))
+            Assert.Contains(" 12 11 11 ", pages(i))
+            Assert.DoesNotContain(" 10 ", pages(i))
+        Next
     End Sub
 
     <Fact>
@@ -573,7 +594,7 @@ Public Class ReportsCTests
         For Each layout In {"1", "2", "3"}
             AssertPdf(WithOption("HourlyChildCountFormat", layout, Function() Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1",
                       "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0")),
-                      "Room " & T, "Kid" & T & ", Kim", "Monday")
+                      "Room " & T, "Kid" & T & ", Kim", "Monday 03/02/2026")
         Next
         ' The SelvaVex summary (ReportFormat 1): the classroom's children in each half hour, 1 from 8:00 to 15:30.
         Assert.Equal("0,1,1,0", Sql("SELECT concat_ws(',', ""_730"", ""_800"", ""_1530"", ""_1600"") FROM ""srptHourlyChildCount_SelvaVex_Summary""(1, " & Prov &

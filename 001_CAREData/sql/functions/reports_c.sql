@@ -282,14 +282,14 @@ LANGUAGE sql STABLE AS $$
     FROM d ORDER BY d."ParentName", d."ChildName", d."InvoiceID"
 $$;
 
--- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates,
--- each child scheduled that day (its schedule's days, tlnkScheduleDetailDay) in a classroom (agency-owned centers with
--- ChildCareCenter 1), with a 1 in each half hour from 6:30 to 22:00 that its schedule covers and no value in the others
--- (the layouts' subtotals count the values), the classroom's count of
--- children that day, its maximum enrollment (0 where none was saved), its primary teacher, and (HasService) whether
--- any child of the classroom is there in that half hour; SortBy 1 orders the children by start time. Rows come in the
--- order of the layouts' groups (date, provider name where the layout groups on it (provname), class name, provider,
--- classroom). db.sh drops the functions first.
+-- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates
+-- (DayDate: its name and date), each child scheduled that day (its schedule's days, tlnkScheduleDetailDay; TypeID 0,
+-- which the layouts read as children) in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each
+-- half hour from 6:30 to 22:00 that its schedule covers and no value in the others (the layouts' subtotals count the
+-- values), the classroom's count of children that day, its maximum enrollment (0 where none was saved), its primary
+-- teacher, and (HasService) whether any child of the classroom is there in that half hour; SortBy 1 orders the
+-- children by start time. Rows come in the order of the layouts' groups (date, provider name where the layout groups
+-- on it (provname), class name, provider, classroom). db.sh drops the functions first.
 DROP TYPE IF EXISTS "rptcHourlyChildCountRow" CASCADE;
 CREATE TYPE "rptcHourlyChildCountRow" AS ("TypeID" integer, "ProviderID" integer, "ProviderName" text, "ClassroomID" integer, "ClassName" text,
     "MaximumEnrollment" integer, "CalendarDate" timestamp, "DayDate" text, "SortBy" text, "ChildCount" bigint, "FooterFlag" integer,
@@ -316,9 +316,9 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
         GROUP BY 1, 2, 3, 4, 5, 6, 7),
     h AS (SELECT (x / 100) * interval '1 hour' + (x % 100) * interval '1 minute' t, '_' || x n
           FROM unnest(ARRAY[630, 700, 730, 800, 830, 900, 930, 1000, 1030, 1100, 1130, 1200, 1230, 1300, 1330, 1400, 1430, 1500, 1530, 1600, 1630, 1700, 1730, 1800, 1830, 1900, 1930, 2000, 2030, 2100, 2130, 2200]) x)
-    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", jsonb_build_object('TypeID', 1, 'ProviderID', k."ProviderID",
+    SELECT (jsonb_populate_record(NULL::"rptcHourlyChildCountRow", jsonb_build_object('TypeID', 0, 'ProviderID', k."ProviderID",
                'ProviderName', k."ProviderName", 'ClassroomID', k."ClassroomID", 'ClassName', k."ClassName", 'MaximumEnrollment', k."MaximumEnrollment",
-               'CalendarDate', k.d, 'DayDate', to_char(k.d, 'FMDay'), 'SortBy', k."Child", 'ChildCount', count(*) OVER (PARTITION BY k."ClassroomID", k.d),
+               'CalendarDate', k.d, 'DayDate', to_char(k.d, 'FMDay MM/DD/YYYY'), 'SortBy', k."Child", 'ChildCount', count(*) OVER (PARTITION BY k."ClassroomID", k.d),
                'FooterFlag', 0, 'TeacherName', te.n, 'ChildTeacherName', k."Child")
            || (SELECT jsonb_object_agg(h.n, CASE WHEN k.t1 <= h.t::time AND k.t2 > h.t::time THEN 1 END)
                       || jsonb_object_agg('HasService' || h.n, EXISTS (SELECT 1 FROM k k2 WHERE k2."ClassroomID" = k."ClassroomID" AND k2.d = k.d
@@ -343,7 +343,7 @@ BEGIN
     END LOOP;
 END
 $$;
--- The SelvaVex summary: the children of each classroom and day in each half hour.
+-- The SelvaVex summary: the children of each classroom and day in each half hour, by date and provider (its groups).
 CREATE OR REPLACE FUNCTION "srptHourlyChildCount_SelvaVex_Summary"("criDivisionID" integer DEFAULT 0, "criProviderID" integer DEFAULT 0,
     "criClassroomID" integer DEFAULT 0, "criChildCareCenter" integer DEFAULT 1, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criSortBy" integer DEFAULT 0)
@@ -352,7 +352,7 @@ RETURNS SETOF "rptcHourlyChildCountRow" LANGUAGE sql STABLE AS $$
                SELECT key, coalesce(sum(value::int), 0) v FROM unnest(array_agg(to_jsonb(r))) j, jsonb_each_text(j) WHERE key ~ '^_[0-9]+$' GROUP BY key) z))).*
     FROM "rptcHourlyChildCount"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy") r
     GROUP BY r."ProviderName", r."ClassName", r."ClassroomID", r."CalendarDate"
-    ORDER BY extract(isodow FROM r."CalendarDate"), r."ProviderName", min(r."ProviderID"), r."ClassName", r."CalendarDate"
+    ORDER BY r."CalendarDate", r."ProviderName", min(r."ProviderID"), r."ClassName"
 $$;
 
 -- The footers of the family letters: the location, telephone, address (and website) of agencies 1, 2, 5 and 6.
