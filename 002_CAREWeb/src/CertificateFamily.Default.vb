@@ -151,10 +151,12 @@ Partial Public Class CertificateFamilyReport_Default
         chkSnack.Visible = noDetail
         chkDinner.Visible = noDetail
         txtTotalHours.Visible = noDetail
+    End Sub
 
+    Private Sub FirstNameHeader_Format(sender As Object, e As EventArgs) Handles FirstNameHeader.Format
         ' FamilyFeeType 0 shows both fees, 1 shows only the full-time fee, and any other value
         ' shows only the part-time fee. When the field is missing or null, visibility is left as
-        ' the previous detail row set it.
+        ' the previous certificate set it.
         If Not Fields("FamilyFeeType") Is Nothing Then
             If Fields("FamilyFeeType").Value IsNot DBNull.Value Then
                 If Fields("FamilyFeeType").Value = 0 Then

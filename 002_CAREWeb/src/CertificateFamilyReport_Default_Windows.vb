@@ -137,7 +137,10 @@ Partial Public Class CertificateFamilyReport_Default_Windows
         chkSnack.Visible = blnVisible
         chkDinner.Visible = blnVisible
         txtTotalHours.Visible = blnVisible
+    End Sub
 
+    ' The fee boxes print in the child's header, before its detail: the family's fee type chooses them there.
+    Private Sub FirstNameHeader_Fees(sender As Object, e As EventArgs) Handles FirstNameHeader.Format
         ' If the fee type is null, both fee boxes keep their current visibility.
         If Fields("FamilyFeeType") IsNot Nothing AndAlso Fields("FamilyFeeType").Value IsNot DBNull.Value Then
             ' 0 shows both fees, 1 shows only the full-time fee, and any other value shows only

@@ -286,6 +286,34 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J125_CertificatesOneAChildShowTheFeesOfEachFamilysFeeType()
+        ' Two families at one provider, each with a fee schedule of its own: fee type 1 prints the full-time fee alone, 0 both.
+        Dim firstKid = 0
+        For Each run In {"1 17.25 9.75", "0 21.50 11.00"}
+            Dim r = run.Split(" "c)
+            Own()
+            Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
+                "f AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT * FROM d) WHERE ""FamilyID"" = {Fam}) " &
+                "INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""FamilyFeeDescriptionID"") " &
+                "SELECT '2020-01-01', 13, 0, " & r(1) & ", " & r(2) & ", 0, d.* FROM d; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, " &
+                """FamilyFeeEffectiveDate"" = '2026-01-01', ""FamilyFeeType"" = " & r(0) & " WHERE ""FamilyID"" = {Fam}"))
+            If firstKid = 0 Then firstKid = Kid
+        Next
+        Sql(Fill("UPDATE ""tblSchedule"" SET ""ProviderID"" = {Prov} WHERE ""ChildID"" = " & firstKid))
+        Dim format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'CertificateFormat'")
+        Try
+            For Each layout In {"1:", "12:$"} ' the standard layout and the Windows one (CertificateFormat 12)
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & layout.Split(":"c)(0) & "' WHERE ""OptionName"" = 'CertificateFormat'")
+                Dim file = Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&ProviderID={Prov}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=2")
+                AssertPdf(file, "{0}17.25|{0}21.50|{0}11.00".Replace("{0}", layout.Split(":"c)(1)))
+                Assert.DoesNotContain("9.75)", file)
+            Next
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format.ToString() & "' WHERE ""OptionName"" = 'CertificateFormat'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J143_EveningSchedulesTickTheDaysOfTheSchedule()
         Own()
         ScheduleMondayWednesdayFriday()
