@@ -189,7 +189,9 @@ Partial Public Class CertificateFamilyReport_DradaBex
             txtVacPayActualEnrolled.Visible = True
             txtVacVariable.Visible = True
         End If
+    End Sub
 
+    Private Sub ProgramNameHeader_Format(sender As Object, e As EventArgs) Handles ProgramNameHeader.Format
         ' Don't show the fees that don't match the selection
         If Me.Fields("FamilyFeeType").Value = 0 Then
             Me.txtFullTimeFee.Visible = True
