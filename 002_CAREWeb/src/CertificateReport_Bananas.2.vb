@@ -185,7 +185,10 @@ Partial Public Class CertificateReport_Bananas
         chkSnack.Visible = sched
         chkDinner.Visible = sched
         txtTotalHours.Visible = sched
+    End Sub
 
+    ' The fee boxes print in the schedule's header, before its detail: the family's fee type chooses them there.
+    Private Sub ScheduleIDHeader_Format(sender As Object, e As EventArgs) Handles ScheduleIDHeader.Format
         ' A fee type of 0 shows both fees, 1 shows full-time only, and any other value shows
         ' part-time only. A DBNull fee type leaves the visibility unchanged.
         If Me.Fields("FamilyFeeType").Value IsNot DBNull.Value Then

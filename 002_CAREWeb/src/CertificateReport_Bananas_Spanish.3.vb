@@ -159,7 +159,10 @@ Partial Public Class CertificateReport_Bananas_Spanish
       chkSnack.Visible = DetailVisible
       chkDinner.Visible = DetailVisible
       txtTotalHours.Visible = DetailVisible
+   End Sub
 
+   ' The fee boxes print in the schedule's header, before its detail: the family's fee type chooses them there.
+   Private Sub ScheduleIDHeader_Format(ByVal sender As Object, ByVal e As EventArgs) Handles ScheduleIDHeader.Format
       ' FamilyFeeType 0 shows both fees, 1 shows full-time only, and any other value shows
       ' part-time only.
       If Fields("FamilyFeeType").Value = 0 Then

@@ -171,7 +171,10 @@ Partial Public Class CertificateReport_CombinedSchedule
         chkSnack.Visible = noDetail
         chkDinner.Visible = noDetail
         txtTotalHours.Visible = noDetail
+    End Sub
 
+    ' The fee boxes print in the child's header, before its detail: the family's fee type chooses them there.
+    Private Sub ChildIDHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChildIDHeader.Format
         ' FamilyFeeType 0 shows both fees and 1 shows full-time only. Any other value shows
         ' part-time only.
         If Fields("FamilyFeeType").Value = 0 Then 'Both

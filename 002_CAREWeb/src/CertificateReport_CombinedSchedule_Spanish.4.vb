@@ -173,6 +173,10 @@ Partial Public Class CertificateReport_CombinedSchedule_Spanish
         chkSnack.Visible = detailExists
         chkDinner.Visible = detailExists
         txtTotalHours.Visible = detailExists
+    End Sub
+
+    ' The fee boxes print in the child's header, before its detail: the family's fee type chooses them there.
+    Private Sub ChildIDHeader_Format(sender As Object, e As EventArgs) Handles ChildIDHeader.Format
         ' Fee type 0 shows both fees and 1 shows only the full-time fee. Any other value shows
         ' only the part-time fee.
         If Me.Fields("FamilyFeeType").Value = 0 Then

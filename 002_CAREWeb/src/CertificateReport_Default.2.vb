@@ -195,23 +195,6 @@ Partial Public Class CertificateReport_Default
         chkDinner.Visible = hasScheduleDetailId
         txtTotalHours.Visible = hasScheduleDetailId
 
-        ' new field to show FullTimeFee & PartTimeFees based on FamilyFeeType
-
-        If (Fields("FamilyFeeType").Value IsNot DBNull.Value) Then
-            ' Type 0 shows both fees, type 1 shows only the full-time fee, and any other value
-            ' shows only the part-time fee.
-            If Fields("FamilyFeeType").Value = 0 Then
-                txtFullTimeFee.Visible = True
-                txtPartTimeFee.Visible = True
-            ElseIf Fields("FamilyFeeType").Value = 1 Then
-                txtFullTimeFee.Visible = True
-                txtPartTimeFee.Visible = False
-            Else
-                txtFullTimeFee.Visible = False
-                txtPartTimeFee.Visible = True
-            End If
-        End If
-
         ' Variable hours replace the start, stop, daily and weekly times with the single
         ' variable-hours text.
         If (Fields("VarHours").Value <> "") Then

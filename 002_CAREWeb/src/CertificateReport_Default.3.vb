@@ -34,6 +34,24 @@ Partial Public Class CertificateReport_Default
     Private Sub ScheduleIDHeader_Format(ByVal sender As Object, ByVal e As EventArgs) Handles ScheduleIDHeader.Format
         'Hide the creation date line
         lblCreationDate.Visible = Not txtCreationDate.Value Is DBNull.Value
+
+        ' The fee boxes print in this header, before its detail: the family's fee type chooses them here.
+        ' new field to show FullTimeFee & PartTimeFees based on FamilyFeeType
+
+        If (Fields("FamilyFeeType").Value IsNot DBNull.Value) Then
+            ' Type 0 shows both fees, type 1 shows only the full-time fee, and any other value
+            ' shows only the part-time fee.
+            If Fields("FamilyFeeType").Value = 0 Then
+                txtFullTimeFee.Visible = True
+                txtPartTimeFee.Visible = True
+            ElseIf Fields("FamilyFeeType").Value = 1 Then
+                txtFullTimeFee.Visible = True
+                txtPartTimeFee.Visible = False
+            Else
+                txtFullTimeFee.Visible = False
+                txtPartTimeFee.Visible = True
+            End If
+        End If
     End Sub
 
 

@@ -37,6 +37,22 @@ Partial Public Class CertificateReport_Default_Windows
         ' shown.
         lblCreationDate.Visible = (txtCreationDate.Value) IsNot (DBNull.Value)
 
+        ' The fee boxes print in this header, before its detail: the family's fee type chooses them here.
+        ' A FamilyFeeType of 0 shows both fees, 1 shows only the full-time fee, and any other
+        ' value shows only the part-time fee. A null value leaves both boxes as they were.
+        If Fields("FamilyFeeType").Value IsNot System.DBNull.Value Then
+            If Fields("FamilyFeeType").Value = 0 Then
+                txtFullTimeFee.Visible = True
+                txtPartTimeFee.Visible = True
+            ElseIf Fields("FamilyFeeType").Value = 1 Then
+                txtFullTimeFee.Visible = True
+                txtPartTimeFee.Visible = False
+            Else
+                txtFullTimeFee.Visible = False
+                txtPartTimeFee.Visible = True
+            End If
+        End If
+
     End Sub
 
 End Class

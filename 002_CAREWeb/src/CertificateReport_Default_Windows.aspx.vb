@@ -260,21 +260,6 @@ Partial Public Class CertificateReport_Default_Windows
         chkDinner.Visible = bHasScheduleDetail
         txtTotalHours.Visible = bHasScheduleDetail
 
-        ' A FamilyFeeType of 0 shows both fees, 1 shows only the full-time fee, and any other
-        ' value shows only the part-time fee. A null value leaves both boxes as they were.
-        If Fields("FamilyFeeType").Value IsNot System.DBNull.Value Then
-            If Fields("FamilyFeeType").Value = 0 Then
-                txtFullTimeFee.Visible = True
-                txtPartTimeFee.Visible = True
-            ElseIf Fields("FamilyFeeType").Value = 1 Then
-                txtFullTimeFee.Visible = True
-                txtPartTimeFee.Visible = False
-            Else
-                txtFullTimeFee.Visible = False
-                txtPartTimeFee.Visible = True
-            End If
-        End If
-
         ' Runs after the schedule-detail check, so this decides the visibility of the start, stop,
         ' daily and weekly hour boxes. A non-empty VarHours shows the variable-hours text in their
         ' place.

@@ -314,6 +314,33 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J125_SavedCertificateShowsTheFeesOfTheFamilysFeeType()
+        ' A family of fee type 1 with a fee schedule of its own: its saved certificate prints the full-time fee alone.
+        Own()
+        Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
+            "f AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT * FROM d) WHERE ""FamilyID"" = {Fam}) " &
+            "INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""FamilyFeeDescriptionID"") " &
+            "SELECT '2020-01-01', 13, 0, 17.25, 9.75, 0, d.* FROM d; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, " &
+            """FamilyFeeEffectiveDate"" = '2026-01-01', ""FamilyFeeType"" = 1 WHERE ""FamilyID"" = {Fam}"))
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Sql("UPDATE ""tcertCertificate"" SET ""Spanish"" = false WHERE ""CertificateID"" = " & certificate)
+        Dim format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'CertificateFormat'")
+        Try
+            ' The standard layout (a certificate of the certificates page), then the Windows one that CertificateFormat 12 chooses (the provider NOA page).
+            For Each run In {"1:CertificateReport/PrintCertificate:CertificateType=2&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1:",
+                             "12:ProviderNOAReport/DisplayReportSingle:DivisionID=0&FamilyID=0&ChildID=0&ProviderID=:$"}
+                Dim r = run.Split(":"c)
+                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & r(0) & "' WHERE ""OptionName"" = 'CertificateFormat'")
+                Dim file = Report("/Reports/" & r(1), "CertificateID=" & certificate & "&" & r(2))
+                AssertPdf(file, r(3) & "17.25|Kim Kid{T}")
+                Assert.DoesNotContain("9.75)", file)
+            Next
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format.ToString() & "' WHERE ""OptionName"" = 'CertificateFormat'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub J143_EveningSchedulesTickTheDaysOfTheSchedule()
         Own()
         ScheduleMondayWednesdayFriday()
