@@ -288,56 +288,47 @@ Public Class ReportsBTests
     <Fact>
     Public Sub J125_CertificatesOneAChildShowTheFeesOfEachFamilysFeeType()
         ' Two families at one provider, each with a fee schedule of its own: fee type 1 prints the full-time fee alone, 0 both.
-        Dim firstKid = 0
-        For Each run In {"1 17.25 9.75", "0 21.50 11.00"}
-            Dim r = run.Split(" "c)
-            Own()
-            Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
-                "f AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT * FROM d) WHERE ""FamilyID"" = {Fam}) " &
-                "INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""FamilyFeeDescriptionID"") " &
-                "SELECT '2020-01-01', 13, 0, " & r(1) & ", " & r(2) & ", 0, d.* FROM d; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, " &
-                """FamilyFeeEffectiveDate"" = '2026-01-01', ""FamilyFeeType"" = " & r(0) & " WHERE ""FamilyID"" = {Fam}"))
-            If firstKid = 0 Then firstKid = Kid
-        Next
+        OwnFees(1, "17.25", "9.75")
+        Dim firstKid = Kid
+        OwnFees(0, "21.50", "11.00")
         Sql(Fill("UPDATE ""tblSchedule"" SET ""ProviderID"" = {Prov} WHERE ""ChildID"" = " & firstKid))
-        Dim format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'CertificateFormat'")
-        Try
-            For Each layout In {"1:", "12:$"} ' the standard layout and the Windows one (CertificateFormat 12)
-                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & layout.Split(":"c)(0) & "' WHERE ""OptionName"" = 'CertificateFormat'")
-                Dim file = Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&ProviderID={Prov}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=2")
-                AssertPdf(file, "{0}17.25|{0}21.50|{0}11.00".Replace("{0}", layout.Split(":"c)(1)))
-                Assert.DoesNotContain("9.75)", file)
-            Next
-        Finally
-            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format.ToString() & "' WHERE ""OptionName"" = 'CertificateFormat'")
-        End Try
+        For Each layout In {"1:", "12:$"} ' the standard layout and the Windows one (CertificateFormat 12)
+            ChildProviderData.WithOption("CertificateFormat", layout.Split(":"c)(0),
+                Sub()
+                    Dim file = Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&ProviderID={Prov}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=2")
+                    AssertPdf(file, "{0}17.25|{0}21.50|{0}11.00".Replace("{0}", layout.Split(":"c)(1)))
+                    Assert.DoesNotContain("9.75)", file)
+                End Sub)
+        Next
     End Sub
 
     <Fact>
     Public Sub J125_SavedCertificateShowsTheFeesOfTheFamilysFeeType()
         ' A family of fee type 1 with a fee schedule of its own: its saved certificate prints the full-time fee alone.
+        OwnFees(1, "17.25", "9.75")
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Sql("UPDATE ""tcertCertificate"" SET ""Spanish"" = false WHERE ""CertificateID"" = " & certificate)
+        ' The standard layout (a certificate of the certificates page), then the Windows one that CertificateFormat 12 chooses (the provider NOA page).
+        For Each run In {"1:CertificateReport/PrintCertificate:CertificateType=2&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1:",
+                         "12:ProviderNOAReport/DisplayReportSingle:DivisionID=0&FamilyID=0&ChildID=0&ProviderID=:$"}
+            Dim r = run.Split(":"c)
+            ChildProviderData.WithOption("CertificateFormat", r(0),
+                Sub()
+                    Dim file = Report("/Reports/" & r(1), "CertificateID=" & certificate & "&" & r(2))
+                    AssertPdf(file, r(3) & "17.25|Kim Kid{T}")
+                    Assert.DoesNotContain("9.75)", file)
+                End Sub)
+        Next
+    End Sub
+
+    ''' <summary>A world of our own whose family has a fee schedule of its own (the full-time and part-time fees of its size) and the fee type.</summary>
+    Private Sub OwnFees(feeType As Integer, fullTime As String, partTime As String)
         Own()
         Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
             "f AS (UPDATE ""tblFamily"" SET ""FamilyFeeSchedule"" = (SELECT * FROM d) WHERE ""FamilyID"" = {Fam}) " &
             "INSERT INTO ""tsysFamilyFee"" (""EffectiveDate"", ""FamilySize"", ""FamilyIncome"", ""FTFee"", ""PTFee"", ""Percentile"", ""FamilyFeeDescriptionID"") " &
-            "SELECT '2020-01-01', 13, 0, 17.25, 9.75, 0, d.* FROM d; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, " &
-            """FamilyFeeEffectiveDate"" = '2026-01-01', ""FamilyFeeType"" = 1 WHERE ""FamilyID"" = {Fam}"))
-        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
-        Sql("UPDATE ""tcertCertificate"" SET ""Spanish"" = false WHERE ""CertificateID"" = " & certificate)
-        Dim format = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'CertificateFormat'")
-        Try
-            ' The standard layout (a certificate of the certificates page), then the Windows one that CertificateFormat 12 chooses (the provider NOA page).
-            For Each run In {"1:CertificateReport/PrintCertificate:CertificateType=2&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1:",
-                             "12:ProviderNOAReport/DisplayReportSingle:DivisionID=0&FamilyID=0&ChildID=0&ProviderID=:$"}
-                Dim r = run.Split(":"c)
-                Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & r(0) & "' WHERE ""OptionName"" = 'CertificateFormat'")
-                Dim file = Report("/Reports/" & r(1), "CertificateID=" & certificate & "&" & r(2))
-                AssertPdf(file, r(3) & "17.25|Kim Kid{T}")
-                Assert.DoesNotContain("9.75)", file)
-            Next
-        Finally
-            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format.ToString() & "' WHERE ""OptionName"" = 'CertificateFormat'")
-        End Try
+            "SELECT '2020-01-01', 13, 0, " & fullTime & ", " & partTime & ", 0, d.* FROM d; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""Size"" = 13, ""IncomeTotal"" = 1000, " &
+            """FamilyFeeEffectiveDate"" = '2026-01-01', ""FamilyFeeType"" = " & feeType & " WHERE ""FamilyID"" = {Fam}"))
     End Sub
 
     <Fact>
