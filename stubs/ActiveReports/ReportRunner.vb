@@ -88,6 +88,8 @@ Namespace GrapeCity.ActiveReports
         Private Records As DataTable
         Private RecordIndex, Fetched As Integer
         Private ActiveGroups As Integer()
+        ' The groups that the last band placed on the page printed in.
+        Private PageGroups As Integer()
         Private ReadOnly GroupPages As New Dictionary(Of Integer, Integer())()
         Private NextGroupId As Integer
         Private ReadOnly RunTime As Date = Date.Now
@@ -120,6 +122,7 @@ Namespace GrapeCity.ActiveReports
                 Footers.Add(If(gfs.Count = Headers.Count, gfs(gfs.Count - 1 - i), Nothing))
             Next
             ReDim ActiveGroups(Headers.Count - 1)
+            ReDim PageGroups(Headers.Count - 1)
 
             ' The data source opens first: its columns are fields holding the first record while ReportStart
             ' runs, and ReportStart can reach the fields that DataInitialize adds.
@@ -335,6 +338,11 @@ Namespace GrapeCity.ActiveReports
             Next
         End Sub
 
+        ' The level of the group header named, else -1.
+        Private Function GroupLevel(name As String) As Integer
+            Return Headers.FindIndex(Function(h) String.Equals(h.Name, name, StringComparison.OrdinalIgnoreCase))
+        End Function
+
         Private Function GroupKeys() As String()
             Dim keys(Headers.Count - 1) As String
             For i = 0 To Headers.Count - 1
@@ -384,10 +392,15 @@ Namespace GrapeCity.ActiveReports
 
         Private Sub EndPage()
             If Page Is Nothing OrElse Embedded Then Return
+            ' The page footer belongs to the groups that the page printed last, not to one whose header opens the next page.
+            Dim open = ActiveGroups
+            ActiveGroups = PageGroups.ToArray()
             Dim band = Render(PF)
-            If band Is Nothing Then Return
-            Y = PageH - R.PageSettings.Margins.Bottom - band.Height
-            PlaceFixed(band)
+            If band IsNot Nothing Then
+                Y = PageH - R.PageSettings.Margins.Bottom - band.Height
+                PlaceFixed(band)
+            End If
+            ActiveGroups = open
         End Sub
 
         Private Sub BreakPage(placing As Section)
@@ -487,6 +500,7 @@ Namespace GrapeCity.ActiveReports
                     GroupPages(id) = {p, p}
                 End If
             Next
+            Array.Copy(ActiveGroups, PageGroups, ActiveGroups.Length)
         End Sub
 
         Private Function Render(s As Section) As Band
@@ -533,7 +547,12 @@ Namespace GrapeCity.ActiveReports
         Private Sub Bind(c As ARControl)
             Dim tb = TryCast(c, TextBox)
             If tb IsNot Nothing Then
-                If Kind(tb) = SummaryType.PageCount Then
+                If Kind(tb) = SummaryType.PageCount AndAlso GroupLevel(tb.SummaryGroup) >= 0 Then
+                    ' Over a group, as far as it has printed: the page within it (running), else its pages.
+                    Dim range As Integer() = Nothing
+                    If Not GroupPages.TryGetValue(ActiveGroups(GroupLevel(tb.SummaryGroup)), range) Then range = {Doc.Pages.Count, Doc.Pages.Count}
+                    tb.Bind(If(tb.SummaryRunning = SummaryRunning.Group, Doc.Pages.Count, range(1)) - range(0) + 1)
+                ElseIf Kind(tb) = SummaryType.PageCount Then
                     tb.Bind(Doc.Pages.Count)
                 ElseIf tb.SummaryType <> SummaryType.None Then
                     If Not Summaries.ContainsKey(tb) Then Summaries(tb) = New Summary()
@@ -554,8 +573,12 @@ Namespace GrapeCity.ActiveReports
             Dim items As New List(Of PageItem)
             If TypeOf c Is TextBox Then
                 Dim tb = DirectCast(c, TextBox)
+                Dim level = GroupLevel(tb.SummaryGroup)
                 If Kind(tb) = SummaryType.PageCount Then
-                    AddText(items, c, tb.Text, tb.Style, False, grow).ForEach(Sub(i) i.Deferred = "{PageCount}")
+                    For Each it In AddText(items, c, tb.Text, tb.Style, False, grow)
+                        it.Deferred = If(level >= 0 AndAlso tb.SummaryRunning = SummaryRunning.Group, "{PageNumber}", "{PageCount}")
+                        If level >= 0 Then it.GroupKey = ActiveGroups(level)
+                    Next
                 Else
                     AddText(items, c, tb.Text, tb.Style, tb.CanGrow, grow)
                 End If

@@ -370,6 +370,52 @@ Public Class ReportsETests
         Next
     End Sub
 
+    ''' <summary>Issue 83: vouchers of lines paid 1,234.56 and 456.78 (25.50 a line where a voucher has more), their checks printed in
+    ''' the layout of a CheckFormat: "text=n" is how many times each text prints.</summary>
+    <Theory>
+    <InlineData(6, 2, 1, "", "CHECK:=2")>
+    <InlineData(4, 2, 1, "", "**VOID**=0|456.7800=2")>
+    <InlineData(4, 1, 1, "", "Payee {T}=2")>
+    <InlineData(7, 1, 30, "", "**VOID**=1")>
+    <InlineData(1, 1, 1, "", "One Thousand Two Hundred Thirty-Four and 56/100=1")>
+    <InlineData(1, 1, 1, "&Address=2", "Mail {T}=0|Town{T}, CA 95000=1")>
+    Public Sub J086_J089_J241_ChecksPrintInTheLayoutOfTheCheckFormat(format As Integer, vouchers As Integer, lines As Integer, form As String, counts As String)
+        Sql("UPDATE ""tblProvider"" SET ""MailAddress1"" = 'Mail " & T & "' WHERE ""ProviderID"" = " & Prov)
+        Dim last = Batches(String.Join(", ", From v In Enumerable.Range(1, vouchers), l In Enumerable.Range(1, lines)
+                                             Select $"(0, {v}, {{Prov}}, {If(lines > 1, "25.50", If(v = 1, "1234.56", "456.78"))}, 0)"))
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & format & "' WHERE ""OptionName"" = 'CheckFormat'")
+        Try
+            Dim file = Report("/Reports/VoucherReport/PrintCheckReport", $"CheckRun=false&DivisionID=1&BatchIDFrom={last}&BatchIDTo={last}&StartingCheckNumber=6001&CheckDate=6/10/2026" & form)
+            For Each c In Fill(counts).Split("|"c)
+                Dim text = c.Split("="c)(0)
+                Assert.Equal(c, text & "=" & RegularExpressions.Regex.Matches(file, RegularExpressions.Regex.Escape("(" & text & ")")).Count)
+            Next
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'CheckFormat'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub J127_EachBankAccountsFooterTotalsItsOwnChecks()
+        ' Checks of 1,234.56 and 550.00 in the world's bank account, one of 100.00 in none: the bank's footer totals 1,784.56.
+        Dim bank = Sql("SELECT ""BankAccountID"" FROM ""tlkpBankAccount"" WHERE ""Description"" = 'Bank " & T & "'")
+        For Each run In {"(0, 1, {Prov}, 1234.56, 0), (0, 2, {Prov}, 550, 0)|&CheckBankAccountID=" & bank, "(0, 3, {Prov}, 100, 0)|"}
+            Dim last = Batches(run.Split("|"c)(0))
+            Report("/Reports/VoucherReport/PrintCheckReport", $"CheckRun=false&DivisionID=1&BatchIDFrom={last}&BatchIDTo={last}&CheckDate=6/10/2026" & run.Split("|"c)(1))
+        Next
+        AssertPdf(Report("/Reports/CheckRegisterReport/DisplayReport", "DivisionID=0&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1"), "1784.5600")
+    End Sub
+
+    <Fact>
+    Public Sub J228_TheLANDALIASheetNumbersThePageWithinTheDay()
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'SignInSheetFormat'")
+        Try
+            Assert.Matches("\(Kid" & T & ", Kim\) Tj[^(]*\(1\) Tj", Report("/Reports/SignInSheetReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'SignInSheetFormat'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J226_J230_ExportsHoldTheRows()
         ' Each page's own export form and button.

@@ -1623,10 +1623,36 @@ RETURNS integer LANGUAGE sql AS $$
     SELECT count(*)::integer FROM u
 $$;
 
+-- A check's amount in words: 1234.56 is "One Thousand Two Hundred Thirty-Four and 56/100".
+CREATE OR REPLACE FUNCTION "ppAmountInWords"(amount numeric) RETURNS text LANGUAGE plpgsql IMMUTABLE AS $$
+DECLARE
+    ones text[] := ARRAY['One', 'Two', 'Three', 'Four', 'Five', 'Six', 'Seven', 'Eight', 'Nine', 'Ten', 'Eleven', 'Twelve', 'Thirteen',
+                         'Fourteen', 'Fifteen', 'Sixteen', 'Seventeen', 'Eighteen', 'Nineteen'];
+    tens text[] := ARRAY['', 'Twenty', 'Thirty', 'Forty', 'Fifty', 'Sixty', 'Seventy', 'Eighty', 'Ninety'];
+    scales text[] := ARRAY['', ' Thousand', ' Million', ' Billion'];
+    n bigint := trunc(abs(amount));
+    part integer;
+    words text;
+    i integer := 1;
+BEGIN
+    WHILE n > 0 LOOP
+        part := n % 1000;
+        IF part > 0 THEN
+            words := concat_ws(' ', concat_ws(' ', ones[part / 100] || ' Hundred',
+                CASE WHEN part % 100 >= 20 THEN tens[part % 100 / 10] || coalesce('-' || ones[part % 10], '') ELSE ones[part % 100] END) || scales[i], words);
+        END IF;
+        n := n / 1000;
+        i := i + 1;
+    END LOOP;
+    RETURN coalesce(words, 'Zero') || ' and ' || to_char(round(abs(amount) * 100) % 100, 'FM00') || '/100';
+END
+$$;
+
 -- Check printing (VoucherReport PrintCheckReport): each voucher (not void, paid by check) the criteria select that no
 -- check pays yet gets a check numbered from criRptCheckNumberStart (else the bank account's next number), dated
 -- criRptCheckDate; the bank account's next number moves on. A duplicate run (criDuplicateRun) prints the checks that
--- pay the vouchers again, numbers unchanged; criRptPreviouslyPrinted adds them to a first run. A row a payment line.
+-- pay the vouchers again, numbers unchanged; criRptPreviouslyPrinted adds them to a first run. A row a payment line;
+-- DuplicateValue numbers the checks of the run, the group that each layout prints a check in.
 CREATE OR REPLACE FUNCTION "srptCheck_CARENET"(
     "criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL,
@@ -1660,6 +1686,12 @@ DECLARE
     num integer;
     chk integer;
     printed integer[] := '{}';
+    -- Physical (2) prints the provider's own address; Mailing its mailing address where it has one.
+    mail boolean := coalesce("criProviderAddress", 1) <> 2;
+    -- The payment lines a page of a check's stub holds (CheckReport_SelriTor: the page less its margins, the check face,
+    -- the stub's header and footer, 5.92 in, over a stub line as it prints, 0.27 in): PageCounter numbers the stub page
+    -- that a line falls on, stub counts the pages before it, lastpage is the check's last.
+    stublines constant integer := 22;
 BEGIN
     IF NOT coalesce("criDuplicateRun", false) THEN
         num := coalesce("criRptCheckNumberStart", (SELECT b."NextCheckNumber" FROM "tlkpBankAccount" b WHERE b."BankAccountID" = "criRptBankAccountID"), 1);
@@ -1687,11 +1719,13 @@ BEGIN
         "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") l WHERE l."CheckID" IS NOT NULL AND NOT l."Void");
     END IF;
     RETURN QUERY
-    SELECT k."CheckNumber", k."CheckDate", t.total, to_char(t.total, 'FM999,999,990.00'), l."VoucherID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"),
-           coalesce(p."MailAddress1", p."Address1"), concat_ws(' ', coalesce(p."MailCity", p."City") || ',', coalesce(p."MailState", p."State"), coalesce(p."MailZipCode", p."ZipCode")),
-           '', p."ProviderName", c."FirstName" || ' ' || c."LastName", l."ProgramID", g."ProgramName", l."StartDate", l."StopDate", l."Units", l."Rate",
-           rt."RateType", ct."CareTime", l."Total", 0, coalesce("criDuplicateRun", false)::integer,
-           coalesce("criDuplicateRun", false), k."DirectDeposit", 1, t.lines::integer, to_char(localtimestamp, 'HH12:MI AM'), 0, 1,
+    SELECT k."CheckNumber", k."CheckDate", t.total, "ppAmountInWords"(t.total), l."VoucherID", "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"),
+           coalesce(CASE WHEN mail THEN p."MailAddress1" END, p."Address1"),
+           concat_ws(' ', coalesce(CASE WHEN mail THEN p."MailCity" END, p."City") || ',', coalesce(CASE WHEN mail THEN p."MailState" END, p."State"), coalesce(CASE WHEN mail THEN p."MailZipCode" END, p."ZipCode")),
+           "ppPayee"(l."PayFamily", l."FamilyID", l."ProviderID"), p."ProviderName", c."FirstName" || ' ' || c."LastName", l."ProgramID", g."ProgramName", l."StartDate", l."StopDate", l."Units", l."Rate",
+           rt."RateType", ct."CareTime", l."Total", 0, dense_rank() OVER (ORDER BY k."CheckNumber", k."CheckID")::integer,
+           coalesce("criDuplicateRun", false), k."DirectDeposit", ((row_number() OVER (PARTITION BY k."CheckID" ORDER BY l."LedgerID") - 1) / stublines + 1)::integer, t.lines::integer,
+           to_char(localtimestamp, 'HH12:MI AM'), ((row_number() OVER (PARTITION BY k."CheckID" ORDER BY l."LedgerID") - 1) / stublines)::integer, ((t.lines - 1) / stublines + 1)::integer,
            a."AgencyName", a."Address1", concat_ws(' ', a."City" || ',', a."State", a."ZipCode"), a."Phone", a."City", a."State", a."ZipCode",
            b."BankName", b."Address1", b."Address2", b."City", b."State", b."ZipCode", b."BankIdentificationNumber1", b."BankIdentificationNumber2",
            b."TransitNumber", b."BankAccountNumber", '', '', '', 0

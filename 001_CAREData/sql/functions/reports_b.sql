@@ -684,7 +684,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J127: the checks (tblCheck) with the payment lines (tblAPLedger, or the archive with DataSource 2) that they pay,
--- and the reconciled, not reconciled and voided totals of the register. CheckType 0 checks, 1 direct deposits, 2 both;
+-- and the reconciled, not reconciled and voided totals of each check's bank account (its footer's). CheckType 0 checks, 1 direct deposits, 2 both;
 -- Void and Reconciled 1 yes, 0 no, 2 either.
 CREATE OR REPLACE FUNCTION "srptCheckRegister"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criProgramID" double precision DEFAULT 0, "criBankAccountID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -732,15 +732,15 @@ LANGUAGE sql STABLE AS $$
           AND (coalesce("criCheckType", 2) = 2 OR ("criCheckType" = 1) = coalesce(k."DirectDeposit", false))
           AND (coalesce("criVoid", 2) = 2 OR ("criVoid" = 1) = coalesce(k."Void", false))
           AND (coalesce("criReconciled", 2) = 2 OR ("criReconciled" = 1) = coalesce(k."Reconciled", false))),
-    t AS (SELECT DISTINCT "CheckID", ctot, "Void", "Reconciled" FROM r)
+    t AS (SELECT DISTINCT "CheckID", "BankAccountID", ctot, "Void", "Reconciled" FROM r)
     SELECT r."CheckID", r."CheckNumber", r."CheckDate", r."CheckPrintedDate", r."BankAccountID", r.bank, r.payto, r.payee, r."Void", r."VoidDate",
            r."Reconciled", CASE WHEN r."DirectDeposit" THEN 'Direct Deposit' ELSE 'Check' END, r.ctot, r."ProgramName", r."StartDate", r."StopDate",
            r."Units", r."Rate", r."Total", r."RateType", r."CareTime", r."BatchID", r."VoucherID", r.cfn, r.cln,
-           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."Reconciled" AND NOT coalesce(t."Void", false)),
-           (SELECT count(*) FROM t WHERE t."Reconciled" AND NOT coalesce(t."Void", false)),
-           (SELECT coalesce(sum(ctot), 0) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
-           (SELECT count(*) FROM t WHERE NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
-           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."Void")
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."BankAccountID" IS NOT DISTINCT FROM r."BankAccountID" AND t."Reconciled" AND NOT coalesce(t."Void", false)),
+           (SELECT count(*) FROM t WHERE t."BankAccountID" IS NOT DISTINCT FROM r."BankAccountID" AND t."Reconciled" AND NOT coalesce(t."Void", false)),
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."BankAccountID" IS NOT DISTINCT FROM r."BankAccountID" AND NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
+           (SELECT count(*) FROM t WHERE t."BankAccountID" IS NOT DISTINCT FROM r."BankAccountID" AND NOT coalesce(t."Reconciled", false) AND NOT coalesce(t."Void", false)),
+           (SELECT coalesce(sum(ctot), 0) FROM t WHERE t."BankAccountID" IS NOT DISTINCT FROM r."BankAccountID" AND t."Void")
     FROM r ORDER BY r."BankAccountID", r."CheckNumber", r."CheckID", r."StartDate"
 $$;
 
