@@ -1688,9 +1688,9 @@ DECLARE
     printed integer[] := '{}';
     -- Physical (2) prints the provider's own address; Mailing its mailing address where it has one.
     mail boolean := coalesce("criProviderAddress", 1) <> 2;
-    -- The payment lines a page of a check's stub holds (CheckReport_SelriTor: the page less its margins, the check face,
-    -- the stub's header and footer, 5.92 in, over a stub line as it prints, 0.27 in): PageCounter numbers the stub page
-    -- that a line falls on, stub counts the pages before it, lastpage is the check's last.
+    -- The payment lines a page of a check's stub holds: CheckReport_SelriTor leaves them 5.92 in of the page below the
+    -- check face and the stub's header and footer, 22 lines as they print (0.27 in, the dates running to a second line).
+    -- PageCounter numbers the stub page that a line falls on, stub counts the pages before it, lastpage is the check's last.
     stublines constant integer := 22;
 BEGIN
     IF NOT coalesce("criDuplicateRun", false) THEN
