@@ -579,6 +579,21 @@ Public Class FamilyScreenTests
         Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, page, "/Tasks/MarkComplete", "familyComplianceTaskID", Regex.Match(page, "<option value=""(\d+)"">Task ").Groups(1).Value))
     End Sub
 
+    ''' <summary>Issue 87: the case information's primary specialist list offers every specialist, and only the primary one once the
+    ''' family has two (UpdateCaseInformation then changes none).</summary>
+    <Fact>
+    Public Sub CaseInformationLocksThePrimarySpecialistOfAFamilyOfTwo()
+        Dim id = AddFamily("Two" & TestData.UniqueText())
+        Dim specs = {"Pat", "Lee"}.Select(Function(n) Sql("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""AgencyID"", ""Active"") VALUES ('" & n & "', 'Lock', 1, true) RETURNING ""SpecialistID""").ToString()).ToArray()
+        Dim choices = Function() Regex.Match(Site.GetPage("/CaseManagement/Family/CaseInformation/" & id), "<select name=""PrimarySpecialistID"">.*?</select>", RegexOptions.Singleline).Value
+        Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", specs(0), "PrimarySpecialist", "true")
+        Assert.Contains("value=""" & specs(1) & """", choices())
+        Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", specs(1), "PrimarySpecialist", "false")
+        Dim locked = choices()
+        Assert.Contains("value=""" & specs(0) & """ selected=""selected""", locked)
+        Assert.DoesNotContain("value=""" & specs(1) & """", locked)
+    End Sub
+
     ''' <summary>J046: an inactive specialist that a family has is flagged by the check the specialist's Add form names;
     ''' the Specialists tab lists the family's inactive specialists in place and tells its primary specialist.</summary>
     <Fact>
@@ -588,7 +603,8 @@ Public Class FamilyScreenTests
         Site.Post("/CaseManagement/FamilySpecialist/Create?parentId=" & id, "FamilyID", id.ToString(), "SpecialistID", spec, "PrimarySpecialist", "true")
         Sql("UPDATE ""tlkpSpecialist"" SET ""Active"" = false WHERE ""SpecialistID"" = " & spec)
         Dim tab = Site.GetPage("/CaseManagement/Family/Specialists/" & id)
-        Assert.Contains("""inactive"":true", PageCalls.CallCheck(Site, Site.GetPage(Link(tab, "FamilySpecialist/Add")), "/FamilySpecialist/Create", "CheckSpecialistStatus", "SpecialistID", spec))
+        Assert.DoesNotContain("CheckSpecialistStatus", Site.GetPage(Link(tab, "FamilySpecialist/Add")))
+        ChildProviderData.WithOption("InactiveSpecialistValidation", "1", Sub() Assert.Contains("""inactive"":true", PageCalls.CallCheck(Site, Site.GetPage(Link(tab, "FamilySpecialist/Add")), "/FamilySpecialist/Create", "CheckSpecialistStatus", "SpecialistID", spec)))
         Assert.Contains(">" & spec & "<", PageCalls.CallForm(Site, tab, "SpecialistList", "SpecialistStatus", "0"))
         Assert.Contains("""SpecialistID"":" & spec & ",", PageCalls.CallForm(Site, tab, "FamilyPrimarySpecialist"))
     End Sub

@@ -5,7 +5,7 @@
     <p><a href="<%= Url.Action("Add", "FamilySpecialist", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilySpecialist", New With {.Area = "CaseManagement", .parentId = Model.ID, .familyID = Model.ID}) %>
     <form data-call method="get" action="<%= Url.Action("SpecialistList", "FamilySpecialist", New With {.Area = "CaseManagement", .familyID = Model.ID}) %>">
-        <select name="SpecialistStatus"><option value="1">Active</option><option value="0">Inactive</option><option value="2">All</option></select>
+        <select name="SpecialistStatus"><% For Each st In ViewData("SpecialistStatuses") %><option value="<%= st.ID %>"<%= If(st.ID = "1", " selected=""selected""", "") %>><%= Html.Encode(st.Text) %></option><% Next %></select>
         <input type="submit" value="List the specialists" />
     </form>
     <form data-call method="get" action="<%= Url.Action("FamilyPrimarySpecialist", "FamilySpecialist", New With {.Area = "CaseManagement", .familyID = Model.ID}) %>"><input type="submit" value="Primary specialist" /></form>

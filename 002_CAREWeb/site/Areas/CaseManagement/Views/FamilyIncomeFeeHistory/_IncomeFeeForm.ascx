@@ -6,7 +6,10 @@
 <% Dim d = Function(v As Object) If(v Is Nothing OrElse CDate(v) = Date.MinValue, "", CDate(v).ToShortDateString())
    Dim familyID = If(Model.FamilyID > 0, Model.FamilyID, ViewData("parentId"))
    Dim assessments = CType(ViewContext.Controller, Object).ReturnIncomeAssessments()
-   Dim fees = ViewData("FamilyFees"), food = ViewData("FoodProgramEligibility") %>
+   Dim fees = ViewData("FamilyFees"), food = ViewData("FoodProgramEligibility")
+   ' The fee type's and fee schedule's rights (AllowView_/AllowAdd_/AllowEdit_FFT, AllowEdit_FFSched): a field that may not be seen is left out, one that may not be changed is read-only.
+   Dim allowed = Function(key As String) CBool(If(ViewData(key), True))
+   Dim locked = Function(key As String) If(allowed(key), New Dictionary(Of String, Object), New Dictionary(Of String, Object) From {{"readonly", "readonly"}}) %>
 <% Html.RenderPartial("_ValidationErrors") %>
 <form method="post" action="<%= If(Model.ID > 0, Url.Action("Update", New With {.id = Model.ID, .parentId = familyID}), Url.Action("Create", New With {.parentId = familyID})) %>" data-checks='[{"url":"<%= Url.Action("ValidateEffectiveDates", New With {.id = CType(Nothing, Object)}) %>","get":true,"flag":"duplicateResult","with":{"ID":"=<%= Model.ID %>","IncomeEffectiveDate":"EffectiveDate","FeeEffectiveDate":"FamilyFeeEffectiveDate","FoodProgramCertDate":"FoodProgramCertDate","incomeAssessment":"IncomeAssessment"},"message":"Another income and fee record of the family has this income effective date, fee effective date or food program cert date."}<% If Model.ID > 0 Then %>,{"url":"<%= Url.Action("CheckIncomeExceedsMaxPercent") %>","get":true,"flag":"IncomeExcess","with":{"familyIncomeFeeHistoryID":"=<%= Model.ID %>"},"message":"The family&#39;s income exceeds the maximum percent of the state median income."}<% End If %>]'>
     <%= Html.Hidden("FamilyID", familyID) %>
@@ -20,12 +23,12 @@
     <p><label for="Size">Family size</label> <%= Html.TextBox("Size", Model.Size) %>
        <label for="FoodProgramSize">Food program size</label> <%= Html.TextBox("FoodProgramSize", Model.FoodProgramSize) %>
        <label for="Report801Aand801BSize">801A/801B size</label> <%= Html.TextBox("Report801Aand801BSize", Model.Report801Aand801BSize) %></p>
-    <p><label for="FamilyFeeType">Fee type</label> <%= Html.TextBox("FamilyFeeType", Model.FamilyFeeType) %>
+    <p><% If allowed("AllowView_FFT") Then %><label for="FamilyFeeType">Fee type</label> <%= Html.TextBox("FamilyFeeType", Model.FamilyFeeType, locked(If(Model.ID > 0, "AllowEdit_FFT", "AllowAdd_FFT"))) %><% End If %>
        <label><%= Html.CheckBox("WaiveFee", CBool(Model.WaiveFee)) %> Waive fee</label>
        <label><%= Html.CheckBox("WaiveFoodProgramEligibility", CBool(Model.WaiveFoodProgramEligibility)) %> Waive food program eligibility</label></p>
     <p><label><%= Html.RadioButton("InitialStateMedian", "True", CBool(Model.InitialStateMedian)) %> Initial</label>
        <label><%= Html.RadioButton("InitialStateMedian", "False", Not CBool(Model.InitialStateMedian)) %> Recertification</label>
        <label><%= Html.CheckBox("NewFamilyFeeSchedule", Model.NewFamilyFeeSchedule.GetValueOrDefault()) %> New fee schedule</label>
-       <% If CBool(If(ViewData("AllowView_FFSched"), False)) Then %><label for="FamilyFeeScheduleDate">Fee schedule date</label> <%= Html.TextBox("FamilyFeeScheduleDate", d(Model.FamilyFeeScheduleDate)) %><% End If %></p>
+       <% If CBool(If(ViewData("AllowView_FFSched"), False)) Then %><label for="FamilyFeeScheduleDate">Fee schedule date</label> <%= Html.TextBox("FamilyFeeScheduleDate", d(Model.FamilyFeeScheduleDate), locked("AllowEdit_FFSched")) %><% End If %></p>
     <input type="submit" value="Save" />
 </form>

@@ -3,11 +3,18 @@
     <%-- A notice (FamilyNOAController.Show, its edit screen): its fields posted to Update (FamilyNOAID, familyID); Delete. --%>
     <h2>Notice of action <%= Model.ID %></h2>
     <form method="post" action="<%= Url.Action("Update", New With {.FamilyNOAID = Model.ID, .familyID = ViewData("FamilyID")}) %>">
-        <% Html.RenderPartial("_Fields", Model) %>
+        <%-- The notice texts' templates (ViewData TextNotes) are the notice text's choices. --%>
+        <% ViewData("FieldAttributes_NOAText") = New Dictionary(Of String, Object) From {{"list", "TextNotes"}}
+           Html.RenderPartial("_Fields", Model) %>
+        <datalist id="TextNotes"><% For Each t In If(ViewData("TextNotes"), New String() {}) %><option value="<%= Html.AttributeEncode(t) %>"></option><% Next %></datalist>
         <p>Appeal date for the notice date: <span data-fill="<%= Url.Action("RecalculateAppealDate") %>" data-on="NOADate" data-get data-key="newAppealDate"></span></p>
         <p>Templates for the notice's type and actions: <span data-fill="<%= Url.Action("RequeryNOATemplates") %>" data-on="FamilyNOATypeID EffectiveDate Spanish InitialApproval Change Recertification Denied Terminated PaymentChange DelinquentFee Referral Ineligibility ReqRcpt ReqChange Checklist Determination" data-get data-with='{"NOATypeID":"FamilyNOATypeID"}' data-key="docs"></span></p>
         <input type="submit" value="Save" />
     </form>
+    <% If CInt(If(ViewData("FamilyPaperless"), 0)) = 1 Then %><p class="notification">The family is paperless.</p><% End If %>
+    <%-- The family's fee projection from the notice's effective date where an option turns it on for notices (ViewData EnableFamilyfeeProjection, EnableCDSSNOAFamilyFeeProjection). --%>
+    <% If CStr(ViewData("EnableFamilyfeeProjection")) = "1" OrElse CStr(ViewData("EnableCDSSNOAFamilyFeeProjection")) = "1" Then %>
+    <form data-call method="get" action="<%= Url.Action("FamilyFeeProjectionResult", "Family") %>"><input type="hidden" name="FamilyID" value="<%= ViewData("FamilyID") %>" /><input type="hidden" name="CalledByNOA" value="1" /><input type="hidden" name="EffectiveDate" value="<%= Model.EffectiveDate.ToShortDateString() %>" /><input type="submit" value="Fee projection" /></form><% End If %>
     <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
     <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
     <%-- Its schedules (ScheduleSelector, by the notice's type), its ST1-09 referrals, and the action form of each action it
@@ -38,6 +45,9 @@
     <form data-call method="get" action="<%= Url.Action("DALLAFEN_TALREVAN_Documents", ids) %>"><select name="docType"><option value="0">Provider</option><option value="1">Participant</option></select> <input type="submit" value="Other documents (ST1-10A)" /></form>
     <form data-call method="get" action="<%= Url.Action("ProviderDocumentSelector", ids) %>"><input type="submit" value="Provider documents" /></form>
     <form data-call method="get" action="<%= Url.Action("ParticipantDocumentSelector", ids) %>"><input type="submit" value="Participant documents" /></form>
-    <form data-call method="post" action="<%= Url.Action("GenerateReminder_CaseNotesAtRequestForDoc", New With {.NOAID = Model.ID}) %>"><select name="GenerationTypeID"><option value="1">Review date</option><option value="2">General note</option></select> <input type="submit" value="Request for documentation reminder" /></form>
+    <%-- Each of them where its option is on (ViewData GenerateReminder, GenerateCaseNotes). --%>
+    <% Dim reminder = CInt(If(ViewData("GenerateReminder"), 0)) <> 0, caseNote = CInt(If(ViewData("GenerateCaseNotes"), 0)) <> 0
+       If reminder OrElse caseNote Then %>
+    <form data-call method="post" action="<%= Url.Action("GenerateReminder_CaseNotesAtRequestForDoc", New With {.NOAID = Model.ID}) %>"><select name="GenerationTypeID"><% If reminder Then %><option value="1">Review date</option><% End If %><% If caseNote Then %><option value="2">General note</option><% End If %></select> <input type="submit" value="Request for documentation reminder" /></form><% End If %>
     <p><%= Html.ActionLink("Back to the notices", "NOA", "Family", New With {.id = ViewData("FamilyID")}, Nothing) %></p>
 </asp:Content>

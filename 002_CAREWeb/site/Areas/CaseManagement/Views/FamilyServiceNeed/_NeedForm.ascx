@@ -22,7 +22,8 @@
     <p><input type="hidden" name="ContactRowCount" value="1" />New contact: <input type="text" name="ContactName1" />
        type ID <input type="text" name="ContactTypeID1" />
        phone <input type="text" name="PhoneNumber1" /> ext. <input type="text" name="Extension1" /></p>
-    <% If adding Then Html.RenderAction("ScheduleInfo", New With {.parentid = ViewData("parentId")}) %>
+    <%-- The first week schedule where the user may add need schedules (ViewData SecurityRights_Schedule). --%>
+    <% If adding AndAlso (ViewData("SecurityRights_Schedule") Is Nothing OrElse ViewData("SecurityRights_Schedule").CanAdd) Then Html.RenderAction("ScheduleInfo", New With {.parentid = ViewData("parentId")}) %>
     <input type="submit" value="Save" />
 </form>
 <%-- The need's contacts, each changed (FamilyServiceNeedContacts/UpdateDetail: id and the line's fields), its details asked

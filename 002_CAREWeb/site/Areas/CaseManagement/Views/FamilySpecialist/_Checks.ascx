@@ -1,3 +1,3 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- The specialist checked before its form saves (CheckSpecialistStatus): an inactive one is refused. --%>
- data-checks='[{"url":"<%= Url.Action("CheckSpecialistStatus") %>","get":true,"flag":"inactive","message":"The specialist is inactive."}]'
+<%-- The specialist checked before its form saves (CheckSpecialistStatus) where the option InactiveSpecialistValidation is on (ViewData CheckInactiveSpecialist): an inactive one is refused. --%>
+<% If CInt(If(ViewData("CheckInactiveSpecialist"), 0)) <> 0 Then %> data-checks='[{"url":"<%= Url.Action("CheckSpecialistStatus") %>","get":true,"flag":"inactive","message":"The specialist is inactive."}]'<% End If %>

@@ -8,7 +8,10 @@
    Dim parentKey = "family" & k & "ID", schedKey = "Family" & k & "ScheduleID"
    Dim action = CStr(ViewContext.RouteData.Values("action"))
    Dim d = Function(v As Object) If(v Is Nothing, "", CDate(v).ToShortDateString())
-   Dim q = "?Header=" & Url.Encode(CStr(If(ViewData("Header"), ""))) & "&" & parentKey & "=" %>
+   Dim q = "?Header=" & Url.Encode(CStr(If(ViewData("Header"), ""))) & "&" & parentKey & "="
+   ' The employment schedule's rights (ViewData AllSecurityRights): its Add, Save and Delete are offered only where allowed.
+   Dim rights = TryCast(ViewData("AllSecurityRights"), IDictionary(Of String, CAREData.SecurityRight))
+   Dim may = Function(what As Func(Of CAREData.SecurityRight, Boolean)) rights Is Nothing OrElse Not rights.ContainsKey("FamilyEmploymentScheduleForm") OrElse what(rights("FamilyEmploymentScheduleForm")) %>
 <% Html.RenderPartial("_ValidationErrors") %>
 <% If action = "Add" Then %>
 <form method="post" action="<%= Url.Action("Create") & q & ViewData(parentKey) %>">
@@ -16,7 +19,7 @@
     <p><label for="EffectiveDate">Effective date</label> <%= Html.TextBox("EffectiveDate", d(Model.EffectiveDate)) %></p>
     <p><label for="WeeklyHours">Weekly hours</label> <%= Html.TextBox("WeeklyHours", Model.WeeklyHours) %></p>
     <p><label for="Memo">Memo</label> <%= Html.TextBox("Memo", Model.Memo) %></p>
-    <input type="submit" value="Save" />
+    <% If may(Function(r) r.CanAdd) Then %><input type="submit" value="Save" /><% End If %>
 </form>
 <% ElseIf action = "Show" Then
        Dim parentID = Model.GetType().GetProperty("Family" & k & "ID").GetValue(Model, Nothing) %>
@@ -24,7 +27,7 @@
     <p><label for="EffectiveDate">Effective date</label> <%= Html.TextBox("EffectiveDate", d(Model.EffectiveDate)) %></p>
     <p><label for="WeeklyHours_Total">Weekly hours</label> <%= Html.TextBox("WeeklyHours_Total", Model.WeeklyHours) %></p>
     <p><label for="Memo">Memo</label> <%= Html.TextBox("Memo", Model.Memo) %></p>
-    <input type="submit" value="Save" />
+    <% If may(Function(r) r.CanEdit) Then %><input type="submit" value="Save" /><% End If %>
 </form>
 <% If k = "School" Then ' A schedule left with no weekly hours is removed (ValidateSchoolSchedule); the lines read again from the saved schedule (RefreshTempSched). %>
 <form data-call method="get" action="<%= Url.Action("ValidateSchoolSchedule") & "?FamilyschoolScheduleID=" & Model.ID %>"><input type="submit" value="Done (a schedule of no hours is removed)" /></form>
@@ -34,7 +37,7 @@
 <p><a href="<%= Url.Action("Add", ctl & "Detail") & "?" & schedKey & "=" & Model.ID %>">Add a line</a></p>
 <% Html.RenderAction("ListContent", ctl & "Detail", New RouteValueDictionary From {{schedKey, Model.ID}, {parentKey, parentID}}) %>
 <% ElseIf action = "List" Then %>
-<p><a href="<%= Url.Action("Add") & q & ViewData(parentKey) %>">Add a schedule</a></p>
+<% If may(Function(r) r.CanAdd) Then %><p><a href="<%= Url.Action("Add") & q & ViewData(parentKey) %>">Add a schedule</a></p><% End If %>
 <% Html.RenderAction("ListContent", New RouteValueDictionary From {{parentKey, ViewData(parentKey)}, {"Header", ViewData("header")}}) %>
 <% Else %>
 <table>
@@ -42,7 +45,7 @@
     <% For Each s In Model %>
     <tr><td><%= d(s.EffectiveDate) %></td><td><%= s.WeeklyHours %></td><td><%= Html.Encode(s.Memo) %></td>
         <td><a href="<%= Url.Action("Show", ctl) & q & ViewData(parentKey) & "&" & schedKey & "=" & s.ID %>">Edit</a>
-            <form data-call method="post" action="<%= Url.Action("Delete", ctl) & "?" & schedKey & "=" & s.ID %>"><input type="submit" value="Delete" /></form></td></tr>
+            <% If may(Function(r) r.CanDelete) Then %><form data-call method="post" action="<%= Url.Action("Delete", ctl) & "?" & schedKey & "=" & s.ID %>"><input type="submit" value="Delete" /></form><% End If %></td></tr>
     <% Next %>
 </table>
 <% End If %>
