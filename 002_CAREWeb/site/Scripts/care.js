@@ -23,6 +23,8 @@
 //    data-with as for checks; data-when names the fields (space-separated) without whose value the fill is not asked.
 //    A field that a fill sets fills what depends on it in turn.
 // 5. A form that a fragment brought (opened in place) names its own rules in data-rules, checked with the page's.
+// 6. A page whose body is marked data-unsaved (the option SaveDataNotification, ViewData UnsavedDataWarningOpt) warns
+//    before it is left with a field changed and its form not posted.
 var care = (function () {
     var months = [31, 29, 31, 30, 31, 30, 31, 31, 30, 31, 30, 31];
 
@@ -365,6 +367,10 @@ var care = (function () {
     }
     document.addEventListener("change", refill);
     document.addEventListener("click", function (e) { if (e.target.type === "button") refill(e); });
+    var unsaved = false;
+    document.addEventListener("change", function (e) { if (e.target.form && !e.target.form.hasAttribute("data-call")) unsaved = true; });
+    document.addEventListener("submit", function (e) { if (!e.defaultPrevented) unsaved = false; });
+    window.addEventListener("beforeunload", function (e) { if (unsaved && document.body.hasAttribute("data-unsaved")) { e.preventDefault(); e.returnValue = ""; } });
     document.addEventListener("DOMContentLoaded", applyProperties);
     return { fails: fails, check: check, outcome: outcome, fieldValues: fieldValues };
 })();
