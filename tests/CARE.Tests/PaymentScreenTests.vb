@@ -409,6 +409,22 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
+    ''' <summary>Issue 86 case 3: payment entry offers a new payment line only to a user whose group may add payment entries.</summary>
+    <Fact>
+    Public Sub PaymentEntryOffersANewLineOnlyToAUserWhoMayAdd()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Dim groupID = AttendanceFeeData.Scalar("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName).ToString()
+        Dim entryForm = PaymentCase.Scalar("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'ProviderPaymentEntryForm'").ToString()
+        Assert.Contains("Add False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", entryForm, "propertyType", "Add", "GroupID", groupID))
+        Dim users As New UtilitiesScreenTests(Site)
+        Dim session = users.SignIn(users.NewUser(CInt(groupID), Nothing), "Passw0rd1")
+        Const newLine = "<input type=""submit"" value=""New payment line"" />"
+        Assert.Contains(newLine, Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"))
+        Assert.DoesNotContain(newLine, Site.Fetch(session, Area & "ProviderPaymentEntry?PPEntryView=1", Nothing))
+    End Sub
+
     ''' <summary>A form's fields that carry a value, as the browser posts them.</summary>
     Private Shared Function FormFields(form As String) As String
         Return String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).

@@ -533,7 +533,7 @@ Public Class UtilitiesScreenTests
     ' ---- helpers ----
 
     ''' <summary>A user made on the Utilities user screen, with password Passw0rd1; its logon.</summary>
-    Private Function NewUser(groupID As Integer, email As String) As String
+    Friend Function NewUser(groupID As Integer, email As String) As String
         Dim logon = "user" & TestData.UniqueText()
         Dim page = Site.Post("/Utilities/User/Create", "Logon", logon, "Email", email, "FirstName", "Test", "LastName", logon, "GroupID", groupID.ToString(),
                              "DivisionID", "1", "DivisionAdmin", "false", "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false",
@@ -543,7 +543,7 @@ Public Class UtilitiesScreenTests
     End Function
 
     ''' <summary>A session of the user signed in through the login page.</summary>
-    Private Function SignIn(logon As String, password As String) As CookieContainer
+    Friend Function SignIn(logon As String, password As String) As CookieContainer
         Dim session As New CookieContainer
         Dim login = Site.Fetch(session, "/Authentication/Login", Nothing)
         Dim body = SiteFixture.SignInForm(login, password).Replace("username=" & SiteFixture.AdminLogon, "username=" & logon)

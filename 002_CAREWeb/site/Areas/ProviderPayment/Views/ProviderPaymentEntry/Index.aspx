@@ -35,7 +35,10 @@
         <label>Pay from <select name="PaymentSource" data-fill="<%= Url.Action("DefaultPaymentSource") %>" data-on="ChildID ProviderID StartDate StopDate" data-key="source"><option value="1">Schedule</option><option value="2"<%= If(ViewData("EnableAttCalc"), " selected=""selected""", "") %>>Attendance</option><option value="3">Recorded attendance</option></select></label>
         <input type="submit" value="Calculate" />
     </form>
+    <% ' A new payment line only for a user who may add payment entries.
+       If ViewData("ProviderPaymentEntryRights") Is Nothing OrElse ViewData("ProviderPaymentEntryRights").CanAdd Then %>
     <form data-call method="get" action="<%= Url.Action("NewDetail") %>"><% fields("ProviderID StartDate! StopDate!") %><input type="submit" value="New payment line" /></form>
+    <% End If %>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(filter & "!") %><input type="submit" value="Check for duplicates" /></form>
     <% ' Before a submission: the queue is not being posted, and the child's program group allows a payment for the month.
        Dim checks = New Object() {New With {.url = Url.Action("ValidatePPQLocking"), .[get] = True, .flag = "isValid", .ok = True},
@@ -54,9 +57,12 @@
         <label>Monthly RMR <input type="text" name="curRMR" value="0" data-fill="<%= Url.Action("ValidateMonthlyRMR") %>" data-get data-on="ChildID ProviderID StartDate StopDate" data-key="curRMRRegular" /></label>
         <label><input type="checkbox" name="MonthlyRMR" value="true" /> Monthly RMR</label>
         <input type="submit" value="Compare the total with the monthly RMR" /></form>
+    <% If ViewData("PPEntryRMRNotesRights") Is Nothing OrElse ViewData("PPEntryRMRNotesRights").CanView Then %>
+    <form method="get" action="<%= Url.Action("RMRAlerts") %>"><% fields("ProviderID") %><input type="submit" value="RMR notes" /></form>
+    <% End If %>
     <form method="post" action="<%= Url.Action("AuthorizeDuplicateSubmission") %>"><% fields(filter) %>
         <label>Control number <input type="text" name="ControlNumber" /></label><input type="submit" value="Authorize a duplicate submission" /></form>
-    <% If ViewData("View") = 2 Then %>
+    <% If ViewData("View") = 2 AndAlso (ViewData("ProviderPaymentEntryMultipleRights") Is Nothing OrElse ViewData("ProviderPaymentEntryMultipleRights").CanView) Then %>
     <h3>Several children</h3>
     <% Dim list = Sub() %>
         <label>Division <input type="text" name="DivisionID" value="0" data-required="data-required" /></label>

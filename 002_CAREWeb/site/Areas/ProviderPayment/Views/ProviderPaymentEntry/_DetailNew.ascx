@@ -21,7 +21,11 @@
     <% Dim total = ask("RecalcTotal", "Rate Units", "total", " data-get data-with='{""Unit"":""Units""}'") %>
     <% If editing Then %><label>Total <input type="text" name="Total" value="<%= Model.Total %>" <%= total %> /></label><% Else %>Total <span class="total" <%= total %>></span><% End If %>
     <% For Each flag In New Dictionary(Of String, Boolean) From {{"Evening", Model.Evening}, {"Weekend", Model.Weekend}, {"Breakfast", Model.Breakfast}, {"Lunch", Model.Lunch}, {"Snack", Model.Snack}, {"Dinner", Model.Dinner}} %>
-    <label><%= Html.CheckBox(flag.Key, flag.Value) %> <%= flag.Key %></label>
+    <% ' Evening and weekend pay: left out without the right to view it, shown as it stands without the right to edit it.
+       Dim ew = flag.Key = "Evening" OrElse flag.Key = "Weekend"
+       If ew AndAlso Not (CBool(If(ViewData("AllowView_EveningWeekend"), True)) AndAlso CBool(If(ViewData("AllowEdit_EveningWeekend"), True))) Then %>
+    <input type="hidden" name="<%= flag.Key %>" value="<%= flag.Value %>" /><% If CBool(If(ViewData("AllowView_EveningWeekend"), True)) Then %><%= flag.Key %>: <%= If(flag.Value, "Yes", "No") %><% End If %>
+    <% Else %><label><%= Html.CheckBox(flag.Key, flag.Value) %> <%= flag.Key %></label><% End If %>
     <% Next %>
     <label>Notes <input type="text" name="Notes" value="<%= Html.AttributeEncode(Model.Notes) %>" /></label>
     <input type="submit" value="Save" />

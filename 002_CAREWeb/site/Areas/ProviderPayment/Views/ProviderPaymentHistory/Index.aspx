@@ -50,7 +50,7 @@
     <h3>Funding source transfer</h3>
     <form method="post" action="<%= Url.Action("FundingSourceTransfer") %>" data-checks="<%= Html.AttributeEncode("[" & division & "]") %>"><% criteria("DivisionID") %><input type="submit" value="List payments to transfer" /></form>
     <% End If %>
-    <p><% If ViewData("CheckWritingOption") Then %><%= Html.ActionLink("Print checks", "PrintCheck") %> | <% End If %>
+    <p><% If ViewData("CheckWritingOption") AndAlso (ViewData("CheckWritingRights") Is Nothing OrElse ViewData("CheckWritingRights").CanView) Then %><%= Html.ActionLink("Print checks", "PrintCheck") %> | <% End If %>
        <%= Html.ActionLink("Print vouchers", "ShowCriteriaForm") %> | <%= Html.ActionLink("Direct deposit export", "ShowDirectDepositExportForm") %> | <%= Html.ActionLink("Clear", "Clear") %>
        <% If ViewData("GEARSExportOption") Then %> | <%= Html.ActionLink("GEARS export", "ShowExportGEARForm") %><% End If %></p>
     <form data-call method="get" action="<%= Url.Action("PrintAction") %>"><input type="submit" value="Voucher print form" /></form>

@@ -39,7 +39,7 @@
             <label>Fixed payments <select name="fixedPayments"><option value="2">All</option><option value="1">Only</option><option value="0">None</option></select></label>
             <label>Sort by <select name="sortBy"><option value="0">Queue</option><option value="1">Provider</option><option value="2">Child</option><option value="3">Service date</option><option value="4">Control number</option></select></label>
             <% If withVoucherDate Then %>
-            <label>Voucher date <input type="text" name="voucherDate" value="<%= CDate(ViewData("VoucherDate")).ToShortDateString() %>" /></label>
+            <label>Voucher date <input type="text" name="voucherDate" value="<%= CDate(ViewData("VoucherDate")).ToShortDateString() %>"<%= If(ViewData("VoucherDateRights") Is Nothing OrElse ViewData("VoucherDateRights").Value.CanEdit, "", " readonly=""readonly""") %> /></label>
             <% End If %>
         </p>
     <% End Sub %>
