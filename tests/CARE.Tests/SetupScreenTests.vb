@@ -224,6 +224,16 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("<td>2500.0000</td>", page())
     End Sub
 
+    ''' <summary>Issue 87: a care time saved with hours that overlap another's is flagged on the care times' list (DateRangeOverlap).</summary>
+    <Fact>
+    Public Sub ACareTimeWhoseHoursOverlapAnothersIsFlaggedOnTheList()
+        Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
+        For Each hours In {({"300", "302"}), ({"301", "303"})}
+            Site.Post("/Setup/CareTime/Create?parentId=0", "Code", tag, "Name", tag & hours(0), "HoursStart", hours(0), "HoursStop", hours(1))
+        Next
+        Assert.Contains("The hours overlap another care time.", Site.GetPage("/Setup/CareTime"))
+    End Sub
+
     ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
     ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays).</summary>
     <Fact>

@@ -48,6 +48,8 @@
             Return If(value Is Nothing, "", value.ToString())
         End Function
 %>
+<% ' Care times: the hours just saved overlap another care time's (CareTimeController's check). %>
+<% If CBool(If(ViewData("DateRangeOverlap"), False)) Then %><p class="notice">The hours overlap another care time.</p><% End If %>
 <table class="list">
     <tr>
         <% For Each c In columns %><th style="width:<%= ViewData(c & "_Width") %>"><%= Html.Encode(System.Text.RegularExpressions.Regex.Replace(c, "(?<=[a-z])(?=[A-Z])", " ")) %></th><% Next %>

@@ -24,7 +24,7 @@
     %>
     <% If id IsNot Nothing AndAlso Not {"", "0"}.Contains(id.ToString()) Then %>
     <p>
-        <% If tokenEdit IsNot Nothing OrElse Not TypeOf id Is String Then %><a href="<%= Url.Action(If(tokenEdit?.Name, "Edit"), row) %>">Edit</a><% End If %>
+        <% If (tokenEdit IsNot Nothing OrElse Not TypeOf id Is String) AndAlso CInt(If(ViewData("HasEditRights"), 1)) <> 0 Then %><a href="<%= Url.Action(If(tokenEdit?.Name, "Edit"), row) %>">Edit</a><% End If %>
         <% If Not TypeOf id Is String Then %><form data-call method="post" action="<%= Url.Action("Delete", row) %>" style="display:inline"><input type="submit" value="Delete" /></form><% End If %>
         <%-- The record's history (the controller's ViewUpdateActivity, by the record's ID), opened here. --%>
         <% If Not TypeOf id Is String AndAlso ViewContext.Controller.GetType().GetMethod("ViewUpdateActivity") IsNot Nothing Then %><form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = id}) %>" style="display:inline"><input type="submit" value="History" /></form><% End If %>
