@@ -208,6 +208,20 @@ Public Class UtilitiesScreenTests
         Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
     End Sub
 
+    ''' <summary>Issue 87: a user's page links the restricted rights only for a user whose group may view them (UserRestrictedRightsObj).</summary>
+    <Fact>
+    Public Sub TheUserPageOffersRestrictedRightsOnlyToAUserWhoMayViewThem()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim restricted = Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'UserRestrictedRightsForm'").ToString()
+        Assert.Contains("View False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", restricted, "propertyType", "View", "GroupID", groupID.ToString()))
+        Dim session = SignIn(NewUser(groupID, Nothing), "Passw0rd1")
+        Assert.Contains(">Restricted rights</a>", Site.GetPage("/Utilities/User/Show/1"))
+        Assert.DoesNotContain(">Restricted rights</a>", Site.Fetch(session, "/Utilities/User/Show/1", Nothing))
+    End Sub
+
     <Fact>
     Public Sub PasswordResetMailsATemporaryPasswordThatMustBeChanged()
         Dim email = TestData.UniqueText() & "@example.org"

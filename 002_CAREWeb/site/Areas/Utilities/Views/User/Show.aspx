@@ -9,8 +9,8 @@
         <p><label><%= Html.CheckBox("IsLockedOut", CBool(If(ViewData("IsLockedOut"), False))) %> Locked out</label></p>
         <input type="submit" value="Save" />
     </form>
-    <p><%= Html.ActionLink("Divisions", "DivisionSelector", New With {.userID = Model.ID}) %> |
-       <%= Html.ActionLink("Restricted rights", "RestrictRightsSelector", New With {.userID = Model.ID}) %> |
+    <p><% If ViewData("ShowAllowedDivision") Is Nothing OrElse ViewData("ShowAllowedDivision").CanView Then %><%= Html.ActionLink("Divisions", "DivisionSelector", New With {.userID = Model.ID}) %> |<% End If %>
+       <% If ViewData("UserRestrictedRightsObj") Is Nothing OrElse ViewData("UserRestrictedRightsObj").CanView Then %><%= Html.ActionLink("Restricted rights", "RestrictRightsSelector", New With {.userID = Model.ID}) %> |<% End If %>
        <%= Html.ActionLink("Users", "Index") %></p>
     <h3>Locked records</h3>
     <table id="LockedProcesses">
