@@ -353,7 +353,10 @@ Public Class AttendanceFeeScreenTests
         Dim receipt = SiteFixture.Form("familyID", d.FamilyID, "referenceNumber", "S" & d.FamilyID, "transactionDate", "04/15/2025", "transactionTypeID", "2", "paymentMethodID", "",
                                        "transactionAmount", "60", "zeroBalance", "false", "applyAmount", "true", "UserID", "1", "DivisionID", "1", "ProgramFilter", "", "DisplayIDs", "1")
         Assert.Contains("Kim Child", Site.GetPage(Button(screen, "Programs") & "?" & receipt))
-        Assert.Contains($"for receipt S{d.FamilyID}", Site.GetPage(Button(screen, "New invoice") & "?" & receipt))
+        Dim newInvoice = Site.GetPage(Button(screen, "New invoice") & "?" & receipt)
+        Assert.Contains($"for receipt S{d.FamilyID}", newInvoice)
+        ' The new invoice's form carries the invoice's own rules (the amount applied), which care.js checks before it posts.
+        Assert.Contains("&quot;Field&quot;:&quot;AmountApplied&quot;,&quot;ComparisonField&quot;:null,&quot;Message&quot;:&quot;A valid amount must be numeric.&quot;", newInvoice)
         Assert.Contains("""result"":true", Site.GetPage(Button(screen, "Clear the receipt's entries") & "?" & receipt))
         Dim invoices = Site.GetPage(Button(screen, "Invoices") & "?" & receipt)
         Assert.Contains("""amountRemaining"":10", PageCalls.CallForm(Site, invoices, "SaveInvoice", "amountApplied", "50"))

@@ -8,7 +8,8 @@
         <p>Templates for the notice's type and actions: <span data-fill="<%= Url.Action("RequeryNOATemplates") %>" data-on="FamilyNOATypeID EffectiveDate Spanish InitialApproval Change Recertification Denied Terminated PaymentChange DelinquentFee Referral Ineligibility ReqRcpt ReqChange Checklist Determination" data-get data-with='{"NOATypeID":"FamilyNOATypeID"}' data-key="docs"></span></p>
         <input type="submit" value="Save" />
     </form>
-    <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <% If CInt(If(ViewData("HasDeleteRights"), 1)) <> 0 Then %><form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <% Else %><p class="notice"><%= Html.Encode(ViewData("ErrorMessage_Delete")) %></p><% End If %>
     <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
     <%-- Its schedules (ScheduleSelector, by the notice's type), its ST1-09 referrals, and the action form of each action it
          is checked for where DisplayActionForm has one: for type 0 under the agency's ZENROVEX format, for types 2 and 4

@@ -3,7 +3,7 @@
     <h2>New invoice <%= ViewData("InvoiceID") %> for receipt <%= Html.Encode(ViewData("ReferenceNumber")) %></h2>
     <p><%= Html.Encode(ViewData("TransactionType")) %> <%= Html.Encode(ViewData("PaymentMethod")) %></p>
     <%-- CreateInvoice enters the receipt's own invoice line with the amount applied to it. --%>
-    <form method="post" action="<%= Url.Action("CreateInvoice") %>">
+    <form method="post" action="<%= Url.Action("CreateInvoice") %>" <% Html.RenderPartial("_FormRules", Nothing, New ViewDataDictionary From {{"ClientSideValidations", ViewData("ClientSideValidations_Invoice")}}) %>>
         <% For Each k In {"FamilyID", "InvoiceID", "TransactionDate", "TransactionTypeID", "PaymentMethodID", "ReferenceNumber", "TransactionAmount"} %>
         <input type="hidden" name="<%= k %>" value="<%= If(TypeOf ViewData(k) Is Date, CDate(ViewData(k)).ToString("MM/dd/yyyy"), ViewData(k)) %>" />
         <% Next %>

@@ -21,13 +21,13 @@
     </form>
     <p><button form="receipt" data-call formaction="<%= Url.Action("ShowDetail") %>">Invoices</button> <button form="receipt" data-call formmethod="post" formaction="<%= Url.Action("AutoApply") %>"
             data-checks='[{"url":"<%= Url.Action("CheckReferenceNumber") %>","get":true,"flag":"exists","message":"The reference number is already used for this family."},{"url":"<%= Url.Action("ValidateDivision") %>","get":true,"message":"You do not have rights to the family&#39;s division."}]'>Auto apply</button>
-       <button form="receipt" data-call formmethod="post" formaction="<%= Url.Action("Post") %>">Post</button> <button form="receipt" formmethod="post" formaction="<%= Url.Action("DeleteReferenceNumber") %>">Delete receipt</button>
+       <button form="receipt" data-call formmethod="post" formaction="<%= Url.Action("Post") %>">Post</button> <% If CInt(If(ViewData("HasDeleteRights"), 1)) <> 0 Then %><button form="receipt" formmethod="post" formaction="<%= Url.Action("DeleteReferenceNumber") %>">Delete receipt</button><% Else %><span class="notice"><%= Html.Encode(ViewData("ErrorMessage_Delete")) %></span><% End If %>
        <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProvider") %>">Providers</button> <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProviderListing") %>">Provider count</button>
        <button form="receipt" data-call formaction="<%= Url.Action("QuickPickProgram") %>">Programs</button> <button form="receipt" formaction="<%= Url.Action("AddInvoice") %>">New invoice</button>
        <button form="receipt" data-call formaction="<%= Url.Action("ClearExistingTransaction") %>">Clear the receipt's entries</button></p>
     <%-- Receipts left unposted, by the current user or all users; the users who post receipts; their receipts printed. --%>
     <form method="get" action="<%= Url.Action("Print") %>">
-        <label>All users <select name="AllUsers"><option value="0">No</option><option value="1">Yes</option></select></label>
+        <label>All users <select name="AllUsers"><option value="0">No</option><option value="1"<%= If(CStr(ViewData("DefaultUserIDCustomProp")) = "1", " selected=""selected""", "") %>>Yes</option></select></label>
         <label>User <select name="UserID" data-fill="<%= Url.Action("RequeryUsers") %>" data-get data-key="user" data-on="AllUsers"><option value="<%= ViewData("UserID") %>">current</option></select></label>
         <button data-call formaction="<%= Url.Action("IncompleteTransactions") %>">Incomplete transactions</button> <input type="submit" value="Print receipts" />
     </form>
