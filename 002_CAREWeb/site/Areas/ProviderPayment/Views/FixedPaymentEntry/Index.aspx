@@ -15,13 +15,17 @@
     <% End Sub
        ' The child's division is checked before a calculation or a submission for a child.
        Dim division = "[{""url"":""" & Url.Action("ValidateDivision") & """,""get"":true,""when"":""ChildID"",""message"":""You do not have rights to this child's division.""}]" %>
-    <form data-call method="post" action="<%= Url.Action("CalculatePayment") %>" data-checks="<%= Html.AttributeEncode(division) %>"><% fields(False) %><input type="submit" value="Calculate" /></form>
+    <% ' Payments are calculated by a user who may edit fixed payment entries and submitted by one who may add them.
+       Dim rights = ViewData("FixedPaymentEntryRights") %>
+    <% If rights Is Nothing OrElse rights.CanEdit Then %><form data-call method="post" action="<%= Url.Action("CalculatePayment") %>" data-checks="<%= Html.AttributeEncode(division) %>"><% fields(False) %><input type="submit" value="Calculate" /></form><% End If %>
     <form data-call method="get" action="<%= Url.Action("ShowDetail") %>"><% fields(False) %><input type="submit" value="Show payments" /></form>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicatePayment") %>"><% fields(True) %><input type="submit" value="Check for duplicates" /></form>
+    <% If rights Is Nothing OrElse rights.CanAdd Then %>
     <form method="post" action="<%= Url.Action("SubmitPayments") %>" data-checks="<%= Html.AttributeEncode(division) %>">
         <% fields(True) %>
         <label>Control number <input type="text" name="ControlNumber" /></label>
         <input type="submit" value="Submit" />
     </form>
+    <% End If %>
     <p><%= Html.ActionLink("Clear", "Clear") %></p>
 </asp:Content>

@@ -4,6 +4,7 @@
     <% Html.RenderPartial("_Att_Detail", Model)
        ' The child, provider and dates of this attendance, for each of its forms.
        Dim period = Sub() %><% For Each key In {"ChildID", "ProviderID", "StartDate", "StopDate"} %><input type="hidden" name="<%= key %>" value="<%= ViewData(key) %>" /><% Next %><% End Sub %>
+    <% If CInt(If(ViewData("ShowAlerts"), 0)) = 1 Then %><form data-call method="get" action="<%= Url.Action("PaymentAlerts") %>"><% period() %><p class="notice">There are alerts for this provider or schedule. <input type="submit" value="Payment alerts" /></p></form><% End If %>
     <form data-call method="get" action="<%= Url.Action("AddAttendance") %>"><% period() %><label>Date <input type="text" name="AttendanceDate" /></label><input type="submit" value="Add attendance" /></form>
     <form data-call method="get" action="<%= Url.Action("TotalWeeklyHours") %>"><% period() %><label>Week <input type="text" name="weekNum" value="1" /></label><input type="submit" value="Weekly hours" /></form>
     <form data-call method="get" action="<%= Url.Action("AttendanceOtherRates") %>"><% period() %><input type="submit" value="Other rates" /></form>

@@ -1,5 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.ProviderPaymentEntry)" %>
 <% If ViewData("Errors") IsNot Nothing Then %><p class="notice"><%= Html.Encode(ViewData("Errors")) %></p><% End If %>
+<% ' The schedules' provider payment notes. %>
+<% For Each n In If(TryCast(ViewData("ppNotes_Display"), IEnumerable), New Object() {}) %><% If n.Text <> "" Then %><p class="notice">Schedule <%= n.Value %>: <%= Html.Encode(n.Text) %></p><% End If %><% Next %>
 <% Dim editing = ViewData("Mode") = "Edit" %>
 <% Dim options = Function(items As IEnumerable, selected As Object) String.Concat(From i In items Select "<option value=""" & Html.AttributeEncode(i.ID) & """" & If(Object.Equals(i.ID, selected), " selected=""selected""", "") & ">" & Html.Encode(i.Name) & "</option>") %>
 <% ' Before a save: the rate within the RMR, the units within what the period allows.

@@ -48,6 +48,8 @@
         <% criteria(False) %>
         <input type="submit" value="Show" />
     </form>
+    <% ' Payments are held or released only by a user who may edit the queue. %>
+    <% If ViewData("ProviderPaymentQueueRights") Is Nothing OrElse ViewData("ProviderPaymentQueueRights").CanEdit Then %>
     <form data-call method="post" action="<%= Url.Action("HoldSelected") %>">
         <label>Queue IDs (comma-separated) <input type="text" name="SelectedItems" /></label>
         <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
@@ -58,6 +60,7 @@
         <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
         <input type="submit" value="Hold all filtered" />
     </form>
+    <% End If %>
     <h3>Check for duplicates and post to vouchers</h3>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
         <% criteria(True) %>
