@@ -208,6 +208,20 @@ Public Class UtilitiesScreenTests
         Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
     End Sub
 
+    ''' <summary>Issue 87: a user's page links the restricted rights only for a user whose group may view them (UserRestrictedRightsObj).</summary>
+    <Fact>
+    Public Sub TheUserPageOffersRestrictedRightsOnlyToAUserWhoMayViewThem()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim restricted = Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'UserRestrictedRightsForm'").ToString()
+        Assert.Contains("View False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", restricted, "propertyType", "View", "GroupID", groupID.ToString()))
+        Dim session = SignIn(NewUser(groupID, Nothing), "Passw0rd1")
+        Assert.Contains(">Restricted rights</a>", Site.GetPage("/Utilities/User/Show/1"))
+        Assert.DoesNotContain(">Restricted rights</a>", Site.Fetch(session, "/Utilities/User/Show/1", Nothing))
+    End Sub
+
     <Fact>
     Public Sub PasswordResetMailsATemporaryPasswordThatMustBeChanged()
         Dim email = TestData.UniqueText() & "@example.org"
@@ -533,7 +547,7 @@ Public Class UtilitiesScreenTests
     ' ---- helpers ----
 
     ''' <summary>A user made on the Utilities user screen, with password Passw0rd1; its logon.</summary>
-    Private Function NewUser(groupID As Integer, email As String) As String
+    Friend Function NewUser(groupID As Integer, email As String) As String
         Dim logon = "user" & TestData.UniqueText()
         Dim page = Site.Post("/Utilities/User/Create", "Logon", logon, "Email", email, "FirstName", "Test", "LastName", logon, "GroupID", groupID.ToString(),
                              "DivisionID", "1", "DivisionAdmin", "false", "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false",
@@ -543,7 +557,7 @@ Public Class UtilitiesScreenTests
     End Function
 
     ''' <summary>A session of the user signed in through the login page.</summary>
-    Private Function SignIn(logon As String, password As String) As CookieContainer
+    Friend Function SignIn(logon As String, password As String) As CookieContainer
         Dim session As New CookieContainer
         Dim login = Site.Fetch(session, "/Authentication/Login", Nothing)
         Dim body = SiteFixture.SignInForm(login, password).Replace("username=" & SiteFixture.AdminLogon, "username=" & logon)

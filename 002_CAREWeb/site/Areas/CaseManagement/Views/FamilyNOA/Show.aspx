@@ -15,7 +15,8 @@
     <%-- The family's fee projection from the notice's effective date where an option turns it on for notices (ViewData EnableFamilyfeeProjection, EnableCDSSNOAFamilyFeeProjection). --%>
     <% If CStr(ViewData("EnableFamilyfeeProjection")) = "1" OrElse CStr(ViewData("EnableCDSSNOAFamilyFeeProjection")) = "1" Then %>
     <form data-call method="get" action="<%= Url.Action("FamilyFeeProjectionResult", "Family") %>"><input type="hidden" name="FamilyID" value="<%= ViewData("FamilyID") %>" /><input type="hidden" name="CalledByNOA" value="1" /><input type="hidden" name="EffectiveDate" value="<%= Model.EffectiveDate.ToShortDateString() %>" /><input type="submit" value="Fee projection" /></form><% End If %>
-    <form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <% If CInt(If(ViewData("HasDeleteRights"), 1)) <> 0 Then %><form data-call method="post" action="<%= Url.Action("Delete", New With {.familyID = ViewData("FamilyID"), .ID = Model.ID}) %>"><input type="submit" value="Delete" /></form>
+    <% Else %><p class="notice"><%= Html.Encode(ViewData("ErrorMessage_Delete")) %></p><% End If %>
     <form data-call method="get" action="<%= Url.Action("ViewUpdateActivity", New With {.lngID = Model.ID}) %>"><input type="submit" value="History" /></form>
     <%-- Its schedules (ScheduleSelector, by the notice's type), its ST1-09 referrals, and the action form of each action it
          is checked for where DisplayActionForm has one: for type 0 under the agency's ZENROVEX format, for types 2 and 4

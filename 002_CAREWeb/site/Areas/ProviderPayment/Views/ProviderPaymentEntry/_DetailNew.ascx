@@ -1,5 +1,7 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.ProviderPaymentEntry)" %>
 <% If ViewData("Errors") IsNot Nothing Then %><p class="notice"><%= Html.Encode(ViewData("Errors")) %></p><% End If %>
+<% ' The schedules' provider payment notes. %>
+<% For Each n In If(TryCast(ViewData("ppNotes_Display"), IEnumerable), New Object() {}) %><% If n.Text <> "" Then %><p class="notice">Schedule <%= n.Value %>: <%= Html.Encode(n.Text) %></p><% End If %><% Next %>
 <% Dim editing = ViewData("Mode") = "Edit" %>
 <% Dim options = Function(items As IEnumerable, selected As Object) String.Concat(From i In items Select "<option value=""" & Html.AttributeEncode(i.ID) & """" & If(Object.Equals(i.ID, selected), " selected=""selected""", "") & ">" & Html.Encode(i.Name) & "</option>") %>
 <% ' Before a save: the rate within the RMR, the units within what the period allows.
@@ -21,7 +23,11 @@
     <% Dim total = ask("RecalcTotal", "Rate Units", "total", " data-get data-with='{""Unit"":""Units""}'") %>
     <% If editing Then %><label>Total <input type="text" name="Total" value="<%= Model.Total %>" <%= total %> /></label><% Else %>Total <span class="total" <%= total %>></span><% End If %>
     <% For Each flag In New Dictionary(Of String, Boolean) From {{"Evening", Model.Evening}, {"Weekend", Model.Weekend}, {"Breakfast", Model.Breakfast}, {"Lunch", Model.Lunch}, {"Snack", Model.Snack}, {"Dinner", Model.Dinner}} %>
-    <label><%= Html.CheckBox(flag.Key, flag.Value) %> <%= flag.Key %></label>
+    <% ' Evening and weekend pay: left out without the right to view it, shown as it stands without the right to edit it.
+       Dim ew = flag.Key = "Evening" OrElse flag.Key = "Weekend"
+       If ew AndAlso Not (CBool(If(ViewData("AllowView_EveningWeekend"), True)) AndAlso CBool(If(ViewData("AllowEdit_EveningWeekend"), True))) Then %>
+    <input type="hidden" name="<%= flag.Key %>" value="<%= flag.Value %>" /><% If CBool(If(ViewData("AllowView_EveningWeekend"), True)) Then %><%= flag.Key %>: <%= If(flag.Value, "Yes", "No") %><% End If %>
+    <% Else %><label><%= Html.CheckBox(flag.Key, flag.Value) %> <%= flag.Key %></label><% End If %>
     <% Next %>
     <label>Notes <input type="text" name="Notes" value="<%= Html.AttributeEncode(Model.Notes) %>" /></label>
     <input type="submit" value="Save" />

@@ -39,7 +39,7 @@
             <label>Fixed payments <select name="fixedPayments"><option value="2">All</option><option value="1">Only</option><option value="0">None</option></select></label>
             <label>Sort by <select name="sortBy"><option value="0">Queue</option><option value="1">Provider</option><option value="2">Child</option><option value="3">Service date</option><option value="4">Control number</option></select></label>
             <% If withVoucherDate Then %>
-            <label>Voucher date <input type="text" name="voucherDate" value="<%= CDate(ViewData("VoucherDate")).ToShortDateString() %>" /></label>
+            <label>Voucher date <input type="text" name="voucherDate" value="<%= CDate(ViewData("VoucherDate")).ToShortDateString() %>"<%= If(ViewData("VoucherDateRights") Is Nothing OrElse ViewData("VoucherDateRights").Value.CanEdit, "", " readonly=""readonly""") %> /></label>
             <% End If %>
         </p>
     <% End Sub %>
@@ -48,6 +48,8 @@
         <% criteria(False) %>
         <input type="submit" value="Show" />
     </form>
+    <% ' Payments are held or released only by a user who may edit the queue. %>
+    <% If ViewData("ProviderPaymentQueueRights") Is Nothing OrElse ViewData("ProviderPaymentQueueRights").CanEdit Then %>
     <form data-call method="post" action="<%= Url.Action("HoldSelected") %>">
         <label>Queue IDs (comma-separated) <input type="text" name="SelectedItems" /></label>
         <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
@@ -58,6 +60,7 @@
         <label><input type="checkbox" name="hold" value="true" checked="checked" /><input type="hidden" name="hold" value="false" /> Hold (else release)</label>
         <input type="submit" value="Hold all filtered" />
     </form>
+    <% End If %>
     <h3>Check for duplicates and post to vouchers</h3>
     <form data-call method="post" action="<%= Url.Action("CheckDuplicateAndLockPayment") %>">
         <% criteria(True) %>
