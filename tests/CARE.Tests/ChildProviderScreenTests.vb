@@ -942,6 +942,35 @@ Public Class ChildProviderScreenTests
                                              ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
     End Function
 
+    ''' <summary>Issue 84 case 5: the schedule's Save all asks the family need and the provider hours checks only where their
+    ''' options (ValidateScheduleWithFamilyNeed, ValidateScheduleWithProviderHours) are on.</summary>
+    <Fact>
+    Public Sub SaveAllAsksTheFamilyNeedAndProviderHoursChecksWhereTheirOptionsAreOn()
+        Dim enrollment = "/CaseManagement/Schedule/Enrollment/" & NewScheduleOfANewChild() & "/0"
+        Dim saveAll = Function() Regex.Match(Site.GetPage(enrollment), "SaveAllDetail[^>]*data-checks='([^']*)'").Groups(1).Value
+        Assert.DoesNotContain("ValidateByFamilyNeed", saveAll())
+        Assert.DoesNotContain("ValidateProviderHours", saveAll())
+        ChildProviderData.WithOption("ValidateScheduleWithFamilyNeed", "1", Sub() Assert.Contains("ValidateByFamilyNeed", saveAll()))
+        ChildProviderData.WithOption("ValidateScheduleWithProviderHours", "1", Sub() Assert.Contains("ValidateProviderHours", saveAll()))
+    End Sub
+
+    ''' <summary>Issue 84 case 6: a new child of a family with a case number starts with it where DefaultCaseNumber (with or
+    ''' without ChildGetsFamilyCaseNumber) is on, and empty under the seeded options.</summary>
+    <Fact>
+    Public Sub NewChildStartsWithTheFamilysCaseNumberWhereTheOptionSaysSo()
+        Dim familyID = ChildProviderData.NewFamily(), caseNumber = "C" & TestData.UniqueText()
+        Using db As New CAREEntities
+            db.Families.Single(Function(f) f.ID = familyID).CaseNumber = caseNumber
+            db.SaveChanges()
+        End Using
+        Dim field = Function() Regex.Match(Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID), "<input id=""CaseNumber""[^>]*>").Value
+        Assert.DoesNotContain(caseNumber, field())
+        ChildProviderData.WithOption("DefaultCaseNumber", "1", Sub()
+                                                                   Assert.Contains("value=""" & caseNumber & """", field())
+                                                                   ChildProviderData.WithOption("ChildGetsFamilyCaseNumber", "1", Sub() Assert.Contains("value=""" & caseNumber & """", field()))
+                                                               End Sub)
+    End Sub
+
     ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row's rate fields fill
     ''' from its rate book row's rates for the rate type and ages (RateBookDetailRate).</summary>
     <Fact>

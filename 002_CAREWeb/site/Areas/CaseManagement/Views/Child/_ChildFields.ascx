@@ -4,7 +4,8 @@
 <% Dim V = Function(n As String) GetType(CAREData.Child).GetProperty(n).GetValue(Model, Nothing) %>
 <table>
 <% For Each f In {"FirstName", "MiddleName", "LastName", "CaseNumber", "SecondaryID", "GEARSClientID", "SSN", "AVS_StateID", "AVS_PersonID"} %>
-<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, V(f)) %></td></tr>
+<%  ' An empty case number starts as the family's where the options give it (ChildGetsFamilyCaseNumber, else DefaultCaseNumber). %>
+<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(f = "CaseNumber" AndAlso String.IsNullOrEmpty(V(f)), If(ViewData("ChildGetsFamilyCaseNumber"), ViewData("DefaultCaseNumber")), V(f))) %></td></tr>
 <% Next %>
 <% For Each f In {"BirthDate", "FirstEnrolled", "TermDate"} %>
 <tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(V(f) Is Nothing, "", CDate(V(f)).ToString("MM/dd/yyyy"))) %></td></tr>
