@@ -36,6 +36,9 @@
             text = value.ToString()
         End If
         If parentId <> 0 AndAlso p.Name = parentKey AndAlso (text Is Nothing OrElse text = "0") Then text = parentId.ToString()
+        ' An empty field starts as the default that the controller gives for it (ViewData "Default<name>": DefaultRelationshipID).
+        Dim given = ViewData("Default" & p.Name)
+        If String.IsNullOrEmpty(text) AndAlso given IsNot Nothing Then text = If(TypeOf given Is Date, CDate(given).ToShortDateString(), given.ToString())
         Dim choices = TryCast(ViewData(p.Name), IEnumerable(Of SelectListItem))
         Dim label = System.Text.RegularExpressions.Regex.Replace(p.Name, "(?<=[a-z])(?=[A-Z])", " ")
 %>

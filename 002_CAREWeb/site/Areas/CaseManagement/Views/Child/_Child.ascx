@@ -1,6 +1,10 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl(Of CAREData.Child)" %>
 <%-- The child's heading and its tabs (ChildController's actions). --%>
 <h2>Child <%= Model.ID %>: <%= Html.Encode(Model.FirstName & " " & Model.LastName) %></h2>
+<%-- The child's notifications (ViewData "ChildNotifications", ChildRepository.Notifications). --%>
+<% For Each note As String In If(TryCast(ViewData("ChildNotifications"), IEnumerable(Of String)), New String() {}) %>
+<p class="notification"><%= Html.Encode(note) %></p>
+<% Next %>
 <p>
 <% For Each tab In {"Show", "Status", "Race", "SpecialNeeds", "Schedules", "Program", "LOA", "NoCareReason", "Transfer", "Immunization", "School", "FixedPayment", "CD9608", "EmergencyContactInfo", "Payments", "Absences"} %>
     <%= Html.ActionLink(tab, tab, "Child", New With {.id = Model.ID}, Nothing) %> |

@@ -10,7 +10,10 @@
 <% For Each f In {"BirthDate", "FirstEnrolled", "TermDate"} %>
 <tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(V(f) Is Nothing, "", CDate(V(f)).ToString("MM/dd/yyyy"))) %></td></tr>
 <% Next %>
-<tr><td>Age</td><td><span data-fill="<%= Url.Action("UpdateAgeBasedOnFiscalDate", "Child") %>" data-on="BirthDate" data-get data-key="fiscalAge"></span> <span data-fill="<%= Url.Action("UpdateAgeBasedOnFiscalDate", "Child") %>" data-on="BirthDate" data-get data-key="fiscalYearCaption"><%= Html.Encode(ViewData("FiscalYearCaption")) %></span></td></tr>
+<% ' The age as of the fiscal year shows where the controller says so (ShowFiscalInfo: frmChild's Dec2Age is visible). %>
+<% If CBool(If(ViewData("ShowFiscalInfo"), False)) Then %>
+<tr><td>Age</td><td><span data-fill="<%= Url.Action("UpdateAgeBasedOnFiscalDate", "Child") %>" data-on="BirthDate" data-get data-key="fiscalAge"><%= ViewData("AgeBasedOnFiscalYear") %></span> <span data-fill="<%= Url.Action("UpdateAgeBasedOnFiscalDate", "Child") %>" data-on="BirthDate" data-get data-key="fiscalYearCaption"><%= Html.Encode(ViewData("FiscalYearCaption")) %></span></td></tr>
+<% End If %>
 <tr><td>GenderID</td><td><%= Html.DropDownList("GenderID", L("Genders", Model.GenderID), "") %></td></tr>
 <tr><td>EthnicityID</td><td><%= Html.DropDownList("EthnicityID", L("Ethnicities", Model.EthnicityID), "") %></td></tr>
 <tr><td>NativeLanguageID</td><td><%= Html.DropDownList("NativeLanguageID", L("NativeLanguages", Model.NativeLanguageID), "") %></td></tr>

@@ -7,5 +7,11 @@
        ViewData("SchoolHoursID") = choices(CType(ViewData("SchoolHours"), IEnumerable(Of CAREData.SchoolHour)).Select(Function(h) New SelectListItem With {.Value = h.ID.ToString(), .Text = h.Name}), Model.SchoolHoursID, If(Model.tlkpSchoolHour Is Nothing, Nothing, Model.tlkpSchoolHour.Name))
        ViewData("FieldAttributes_SchoolTrackID") = New Dictionary(Of String, Object) From {{"data-fill", Url.Action("SchoolTracksPerSchool")}, {"data-on", "SchoolID"}}
        ViewData("FieldAttributes_SchoolHoursID") = New Dictionary(Of String, Object) From {{"data-fill", Url.Action("SchoolHoursPerSchool")}, {"data-on", "SchoolID"}}
+       ' The dates are locked where the user's group may not add or change them (DatesSecurityRights, ChildSchoolDatesForm).
+       Dim dates = ViewData("DatesSecurityRights")
+       If dates IsNot Nothing AndAlso Not If(Model.ID = 0, dates.CanAdd, dates.CanEdit) Then
+           ViewData("FieldAttributes_StartDate") = New Dictionary(Of String, Object) From {{"readonly", "readonly"}}
+           ViewData("FieldAttributes_StopDate") = ViewData("FieldAttributes_StartDate")
+       End If
    End If
    Html.RenderPartial("~/Views/Shared/_Fields.ascx", Model) %>

@@ -10,6 +10,8 @@
     <input type="hidden" name="SelectTasks" value="<%= If(ViewData("SelectTasks"), "").ToString() %>" />
     <% ' A new reminder starts at the family's primary specialist (FamilySpecialistID).
        If adding AndAlso Model IsNot Nothing AndAlso Model.SpecialistID Is Nothing AndAlso CInt(If(ViewData("FamilySpecialistID"), 0)) > 0 Then Model.SpecialistID = ViewData("FamilySpecialistID")
+       ' The due date is required where the option says so (RequireDueDate).
+       If CInt(If(ViewData("RequireDueDate"), 0)) = 1 Then ViewData("FieldAttributes_DueDate") = New Dictionary(Of String, Object) From {{"data-required", "data-required"}}
        Html.RenderPartial("_Fields", Model) %>
     <input type="submit" value="Save" />
 </form>

@@ -12,7 +12,10 @@
        {"data-fill", Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)})},
        {"data-on", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-when", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-with", "{""RatetypeID"":""RateTypeID""}"}}, New Dictionary(Of String, Object))
    For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
-<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(ViewData(f), V(f)), RateFill(f)) %></td></tr>
+<%  ' The program starts as that of the schedule's rows (ChildLevelProgramID), else the child's default (DefaultProgram); it is left out where its custom property hides it (ProgramVisibility_CustomProp).
+    If f = "ProgramID" AndAlso Not CBool(If(ViewData("ProgramVisibility_CustomProp"), True)) Then Continue For
+    Dim start = If(f = "ProgramID" AndAlso V(f) Is Nothing, If(CInt(If(ViewData("ChildLevelProgramID"), 0)) <> 0, ViewData("ChildLevelProgramID"), ViewData("DefaultProgram")), V(f)) %>
+<tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.TextBox(f, If(ViewData(f), start), RateFill(f)) %></td></tr>
 <% Next %>
 <% For Each f In {"Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday", "Variable", "Evening", "Weekend", "Breakfast", "Lunch", "Snack", "Dinner", "FixedFee"} %>
 <tr><td><label for="<%= f %>"><%= f %></label></td><td><%= Html.CheckBox(f, CBool(If(V(f), False))) %></td></tr>

@@ -6,8 +6,10 @@
 <% Dim R = Function(action As String) Url.RouteUrl("ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .ScheduleDetailView = view, .action = action, .paymentTypeCode = ViewData("paymentTypeCode")}) %>
 <h3>Schedule rows (<%= ViewData("paymentTypeCode") %>)</h3>
 <p>
-<% If ViewData("HasAddRights") = 1 Then %><a href="<%= R("Add") %>">Add row</a> |<% End If %>
-<a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a>
+<% ' Rows are added or generated only while no payments are made (AllowChange); generated only with the right of the schedule's page (AutoSchedRights).
+   Dim allow = CBool(If(ViewData("AllowChange"), True)), auto = If(ViewContext.ParentActionViewContext Is Nothing, Nothing, ViewContext.ParentActionViewContext.ViewData("AutoSchedRights")) %>
+<% If ViewData("HasAddRights") = 1 AndAlso allow Then %><a href="<%= R("Add") %>">Add row</a> |<% End If %>
+<% If allow AndAlso (auto Is Nothing OrElse auto.CanView) Then %><a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a><% End If %>
 </p>
 <% ' The rows are saved to the schedule with its certification notes (the schedule's page's, as they stand) and alerts to add to its payment notes.
    Dim schedule = TryCast(If(ViewContext.ParentActionViewContext IsNot Nothing, ViewContext.ParentActionViewContext.ViewData.Model, Nothing), CAREData.Schedule) %>

@@ -4,7 +4,9 @@
 <% Dim isAdd = Model Is Nothing OrElse CInt(Model.ID) = 0 %>
 <h2><%= If(isAdd, "Add", "Edit") %> <%= Html.Encode(ViewContext.RouteData.Values("controller")) %></h2>
 <form method="post" action="<%= If(isAdd, Url.Action("Create", New With {.parentId = ViewData("parentId")}), Url.Action("Update", New With {.id = Model.ID, .parentId = ViewData("parentId")})) %>">
-    <% Html.RenderPartial("_Fields", Model) %>
+    <% ' The due date is required where the option says so (RequireDueDate).
+       If CInt(If(ViewData("RequireDueDate"), 0)) = 1 Then ViewData("FieldAttributes_DueDate") = New Dictionary(Of String, Object) From {{"data-required", "data-required"}}
+       Html.RenderPartial("_Fields", Model) %>
     <%= Html.Hidden("SubmitFromAdd", isAdd.ToString()) %>
     <label for="SelectTasks">SelectTasks</label> <%= Html.TextBox("SelectTasks", ViewData("SelectTasks")) %>
     <input type="submit" value="Save" />
