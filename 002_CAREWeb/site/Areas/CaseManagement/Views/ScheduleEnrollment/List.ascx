@@ -7,9 +7,10 @@
 <h3>Schedule rows (<%= ViewData("paymentTypeCode") %>)</h3>
 <p>
 <% ' Rows are added or generated only while no payments are made (AllowChange); generated only with the right of the schedule's page (AutoSchedRights).
-   Dim allow = CBool(If(ViewData("AllowChange"), True)), auto = If(ViewContext.ParentActionViewContext Is Nothing, Nothing, ViewContext.ParentActionViewContext.ViewData("AutoSchedRights")) %>
+   Dim allow = CBool(If(ViewData("AllowChange"), True)), auto = If(ViewContext.ParentActionViewContext Is Nothing, Nothing, ViewContext.ParentActionViewContext.ViewData("AutoSchedRights"))
+   Dim generate = allow AndAlso (auto Is Nothing OrElse auto.CanView) %>
 <% If ViewData("HasAddRights") = 1 AndAlso allow Then %><a href="<%= R("Add") %>">Add row</a> |<% End If %>
-<% If allow AndAlso (auto Is Nothing OrElse auto.CanView) Then %><a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a><% End If %>
+<% If generate Then %><a href="<%= Url.Action("GenerateAutoSchedule", "ScheduleEnrollment", New With {.scheduleID = ViewData("parentId")}) %>">Generate rows</a><% End If %>
 </p>
 <% ' The rows are saved to the schedule with its certification notes (the schedule's page's, as they stand) and alerts to add to its payment notes.
    Dim schedule = TryCast(If(ViewContext.ParentActionViewContext IsNot Nothing, ViewContext.ParentActionViewContext.ViewData.Model, Nothing), CAREData.Schedule) %>
@@ -23,8 +24,8 @@
    Dim A = Function(action As String) Url.Action(action, "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object), .id = CType(Nothing, Object)})
    Dim Q = Function(action As String, rest As String) A(action) & If(A(action).Contains("?"), "&", "?") & rest %>
 <form data-call method="get" action="<%= A("AutoScheduleCriteria") %>"><input type="hidden" name="scheduleID" value="<%= ViewData("parentId") %>" />
-    <input type="submit" value="Generate rows (criteria)" />
-    <button type="submit" data-call formaction="<%= Q("AutoVarScheduleCriteria", "ID=0") %>">Generate variable rows (criteria)</button>
+    <% If generate Then %><input type="submit" value="Generate rows (criteria)" />
+    <button type="submit" data-call formaction="<%= Q("AutoVarScheduleCriteria", "ID=0") %>">Generate variable rows (criteria)</button><% End If %>
     <button type="submit" data-call formmethod="post" formaction="<%= A("CalculateTotals") %>">Totals</button>
     <button type="submit" data-call formaction="<%= A("GetChildSchoolHours") %>">Child's school hours</button>
     <button type="submit" data-call formaction="<%= A("VariableScheduleSelection") %>">Regular or variable</button>
