@@ -126,6 +126,12 @@ Partial Public Class ProviderNOAReport_Bulk
             .Value = certID,
             .PromptUser = False
         })
+        noaReport.Parameters.Add(New Parameter With {
+            .Key = "_CertificateID",
+            .Type = Parameter.DataType.BigInt,
+            .Value = certID,
+            .PromptUser = False
+        })
 
         ' Set the Provider NOA format
         noaReport.Parameters.Add(New Parameter With {

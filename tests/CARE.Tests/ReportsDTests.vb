@@ -435,6 +435,13 @@ Public Class ReportsDTests
         AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReportSingle", "CertificateID=" & cert), "W-9 {T}|Kim Kid{T}|Docs {T}")
     End Sub
 
+    ''' <summary>The termination notices in bulk in the GARNOBEX layout (ProviderNOAFormat 7), which reads its certificate's children.</summary>
+    <Fact>
+    Public Sub J209_ProviderTerminationNoticesInBulkInTheGARNOBEXLayout()
+        ChildProviderData.WithOption("ProviderNOAFormat", "7", Sub() AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport",
+            "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat=1&EffectiveDate=12/31/2026"), "Pat Fam{T}|Kim Kid{T}"))
+    End Sub
+
     <Fact>
     Public Sub J210_NonOperationalDays_CountedPerProvider()
         Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
