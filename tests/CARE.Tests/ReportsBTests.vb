@@ -267,6 +267,18 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub J125_ELRATIACertificatePrintsTheDaysOfTheSchedule()
+        Own()
+        ScheduleMondayWednesdayFriday()
+        ChildProviderData.WithOption("CertificateFormat", "5",
+            Sub()
+                Dim file = Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=1")
+                AssertPdf(file, "Monday|Wednesday|Friday")
+                Assert.DoesNotContain("(Tuesday)", file)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub J125_CertificatePrintsTheFamilysFeeInForce()
         Own()
         ' The family's own fee schedule for its size (13) and income: 17.25 / 9.75 with its income of January, 21.50 / 11.00 with that of June.

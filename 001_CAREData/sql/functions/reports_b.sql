@@ -1783,7 +1783,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
     CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
     CROSS JOIN generate_series(1, 7) g
-    WHERE (g IN (1, 7)) = x."Weekend"
+    WHERE (ARRAY[x."Sunday", x."Monday", x."Tuesday", x."Wednesday", x."Thursday", x."Friday", x."Saturday"])[g]
     ORDER BY x."ProviderID", x."ChildID", x."ScheduleID", x."ScheduleDetailID", g
 $$;
 
