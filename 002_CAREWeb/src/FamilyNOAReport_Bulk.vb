@@ -369,6 +369,89 @@ Public Class FamilyNOAReport_Bulk
                                 noaReport = New FamilyNOAReport_DALLAFEN_Default_ST116
                             End If
                         End If
+                    Case Enumerations.FamilyNOAReport_DALLAFEN_Format.VALSATRO
+                        ' As the single print: the TALREVAN procedures and layouts, but its own ST112.
+                        If chkChange.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST114"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST114
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST114
+                            End If
+                        End If
+                        If chkDenied.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST111"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST111
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST111
+                            End If
+                        End If
+                        If chkInitialApproval.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_VALSATRO_ST112"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST112
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATRO_ST112
+                            End If
+                        End If
+                        If chkTerminated.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST113"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST113
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST113
+                            End If
+                        End If
+                        If chkReqRcpt.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110
+                            End If
+                        End If
+                        If chkReqChange.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110B"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110B
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
+                            End If
+                        End If
+                        If chkChecklist.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110A"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110A
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110A
+                            End If
+                        End If
+                        If chkPaymentChange.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST115"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST115
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST115
+                            End If
+                        End If
+                        If chkReferral.Checked Then
+                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST109"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST109
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST109
+                            End If
+                        End If
+                        If chkIneligibility.Checked Then
+                            If spanish Then
+                                fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST116_Spanish"
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST116
+                            Else
+                                fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST116"
+                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST116
+                            End If
+                        End If
                 End Select
             ' Request-for-documentation has one layout regardless of language.
             Case 3
@@ -383,9 +466,17 @@ Public Class FamilyNOAReport_Bulk
                         Else
                             noaReport = New FamilyNOAReport_DALLAFEN_ELRATIA_ST106
                         End If
+                    Case Enumerations.FamilyNOAReport_DALLAFEN_Format.VALSATRO
+                        [paramArray].Add(New SqlParameter("@criSpanish", spanish))
+                        fieldFormatProcedureName = "srptFamilyNOA_VALSATRO_ST106"
+                        If spanish Then
+                            noaReport = New FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST106
+                        Else
+                            noaReport = New FamilyNOAReport_DALLAFEN_VALSATRO_ST106
+                        End If
                     Case Else
-                        ' Only this branch sends @criSpanish, so only srptFamilyNOA_TALREVAN_ST106
-                        ' receives the language. Every other procedure gets @criNOAID alone.
+                        ' Only the ST106 procedures other than ELRATIA's receive the language. Every
+                        ' other procedure gets @criNOAID alone.
                         [paramArray].Add(New SqlParameter("@criSpanish", spanish))
                         fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST106"
                         If spanish Then

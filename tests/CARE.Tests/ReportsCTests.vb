@@ -632,12 +632,13 @@ Public Class ReportsCTests
             If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
         Next
     End Sub
-    ''' <summary>Bulk DALLAFEN notices (type 2) in the layouts the option FamilyNOAFormatDALLAFEN picks: the Consortium layout (3)
-    ''' and the standard layouts (5) of a denial (ST111) and a change (ST114), each printing the family's notice.</summary>
+    ''' <summary>Bulk DALLAFEN notices (type 2) in the layouts the option FamilyNOAFormatDALLAFEN picks: the Consortium layout (3),
+    ''' the standard layouts (5) of a denial (ST111) and a change (ST114) and VALSATRO's approval (11, ST112), each printing the family's notice.</summary>
     <Theory>
     <InlineData("3", "Change")>
     <InlineData("5", "Denied")>
     <InlineData("5", "Change")>
+    <InlineData("11", "InitialApproval")>
     Public Sub J160_BulkNoticesInTheDALLAFENLayouts(format As String, action As String)
         Dim file = WithOption("FamilyNOAFormatDALLAFEN", format, Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
             "FamilyNOATypeID", "2", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
