@@ -1,7 +1,7 @@
 ' Stand-in for GrapeCity ActiveReports, written from the project's callers: the plain text work of
 ' the stand-in engine: OutputFormat formatting, the few CSS keys it honours (font-size, text-align),
 ' word wrapping with Helvetica's average widths, RTF to plain text, and the DataField expressions
-' the designers write ("=[A] + "" "" + [B]", "=A+B+C", "=1").
+' the designers write ("=[A] + "" "" + [B]", "=[A]+', '+[B]", "=A+B+C", "=1").
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -211,13 +211,13 @@ Namespace GrapeCity.ActiveReports
                 ElseIf c = "-"c Then
                     pos += 1
                     Return Arith(0D, "-"c, Atom())
-                ElseIf c = """"c Then
+                ElseIf c = """"c OrElse c = "'"c Then
                     Dim sb As New StringBuilder()
                     pos += 1
                     While pos < s.Length
-                        If s(pos) = """"c Then
-                            If pos + 1 < s.Length AndAlso s(pos + 1) = """"c Then
-                                sb.Append(""""c)
+                        If s(pos) = c Then
+                            If pos + 1 < s.Length AndAlso s(pos + 1) = c Then
+                                sb.Append(c)
                                 pos += 2
                                 Continue While
                             End If

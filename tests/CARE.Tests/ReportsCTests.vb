@@ -646,6 +646,16 @@ Public Class ReportsCTests
         AssertPdf(file, "Pat Fam" & T)
     End Sub
 
+    ''' <summary>The standard DALLAFEN referral (ST1-09) and ineligibility (ST1-16) letters greet the parent by name.</summary>
+    <Theory>
+    <InlineData("Referral", "\(Dear\) Tj ET\s+BT [^(]*\(Pat Fam{T}\) Tj")>
+    <InlineData("Ineligibility", "\(Dear Pat Fam{T}, \) Tj")>
+    Public Sub J160_DALLAFENLettersGreetTheParent(action As String, greeting As String)
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1").ToString()
+        Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 2, ""InitialApproval"" = false, """ & action & """ = true WHERE ""FamilyNOAID"" = " & noa)
+        Assert.Matches(greeting.Replace("{T}", T), WithOption("FamilyNOAFormatDALLAFEN", "5", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)))
+    End Sub
+
     ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
     <Fact>
     Public Sub J160_ANewFamilysNoticeWithoutAFeePrints()

@@ -1834,7 +1834,7 @@ CREATE TYPE "rptcFamilyNOARow" AS ("CertStartDate" timestamp, "EffectiveDate" ti
     "FirstFamilyPayment" numeric, "CaliforniaStatePreschool" boolean, "AlternativePayment" boolean, "CalWORKsStage3" boolean, "GeneralChildCare"
     boolean, "CalWORKsStage2" boolean, "LogoFile" text, "FamilyNameCaseNumber" text, "BodyText1" text, "BodyText3" text, "Phone" text, "CaseNumber"
     text, "DueDate" timestamp, "LicContact1" text, "LicContact2" text, "Title" text, "CounterID" integer, "PhoneNumber" text, "ContactName" text,
-    "VacancyDate" timestamp, "Primaryfirstname" text, "PrimaryMiddlename" text, "PrimaryLastname" text, "PID" text, "Address1" text, "Address2" text,
+    "VacancyDate" timestamp, "PrimaryMiddleName" text, "PID" text, "Address1" text, "Address2" text,
     "FirstName" text, "LastName" text, "HearingAddress1" text, "HearingAddress2" text, "LocalLegalAidAddress1" text, "LocalLegalAidAddress2" text,
     "GroupCounter" text, "StartDate" timestamp, "EndDate" timestamp, "RateOld" text, "RateTypeOld" text, "PaymentMethodOld" text, "PaymentMethodNew"
     text, "RateNew" text, "RateTypeNew" text, "OtherDescription" text, "StopDate" timestamp, "ProviderNameNew" text, "X1" text, "Rate1" numeric,
