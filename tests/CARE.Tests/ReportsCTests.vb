@@ -656,6 +656,18 @@ Public Class ReportsCTests
         Assert.Matches(greeting.Replace("{T}", T), WithOption("FamilyNOAFormatDALLAFEN", "5", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)))
     End Sub
 
+    ''' <summary>A bulk notice of a family whose document language is Spanish prints in Spanish and keeps the language, as the Add screen does.</summary>
+    <Fact>
+    Public Sub J160_BulkNoticeInTheFamilysDocumentLanguage()
+        Dim spanish = Sql("INSERT INTO ""tlkpNativeLanguage"" (""NativeLanguage"") VALUES ('Spanish') RETURNING ""NativeLanguageID""").ToString()
+        Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = " & spanish & " WHERE ""FamilyID"" = " & Fam)
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "7", Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
+            "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+            "ShowTerminated", "0", "NOADate", "03/31/2026", "GivenDate", "03/31/2026", "NOAText", "Lang " & T, "InitialApproval", "true", "Mailed", "true")),
+            "1.A. Solicitud de servicios")
+        Assert.Equal(spanish, Sql("SELECT ""DocumentLanguageID"" FROM ""tlnkFamilyNOA"" WHERE ""NOAText"" = 'Lang " & T & "'").ToString())
+    End Sub
+
     ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
     <Fact>
     Public Sub J160_ANewFamilysNoticeWithoutAFeePrints()

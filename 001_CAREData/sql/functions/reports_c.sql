@@ -2087,8 +2087,8 @@ $$;
 
 -- Bulk notices of action (J160, from the A/R aging or the recertification list): a notice for each family the list
 -- gives, of the type, dates, texts, actions and distribution chosen (the effective date, when none is given, the
--- family's certification stop plus NumberOfDays), with the documents asked for; the new notices, which the bulk
--- report prints each in its layout. The names the code calls the old default layout by are both served.
+-- family's certification stop plus NumberOfDays), with the documents asked for and the family's document language (Spanish
+-- where it is Spanish, as the single print reads it); the new notices, which the bulk report prints each in its layout. The names the code calls the old default layout by are both served.
 CREATE OR REPLACE FUNCTION "rptcFamilyNOABulk"(fams integer[], stops timestamp[], typ integer, noadate timestamp, eff timestamp, days integer,
     appeal timestamp, txt text, just text, f_init boolean, f_denied boolean, f_change boolean, f_pay boolean, f_delinq boolean, f_term boolean,
     f_det boolean, f_ref boolean, f_inel boolean, f_rcpt boolean, f_reqchg boolean, f_check boolean, f_recert boolean, mailed boolean,
@@ -2103,14 +2103,15 @@ LANGUAGE sql VOLATILE AS $$
             "DelinquentFee", "Referral", "Ineligibility", "ReqRcpt", "ReqChange", "Checklist", "TypeOfChangeHours", "TypeOfChangeRate",
             "TypeOfChangeLeaveOfAbsence", "TypeOfChangeOther", "Given", "GiveDate", "CertifiedMail", "Mailed", "OtherDistribution", "OtherDistributionDesc",
             "TrackingNumber", "OtherChildCareReceipts", "ExcludePrivateScheduleHours", "Title5", "Title22", "EducationCode", "BoardPolicy", "FundingTerms",
-            "OtherJustification", "Printed", "SpecialistID", "EntryUserID", "EntryDate")
+            "OtherJustification", "Printed", "SpecialistID", "EntryUserID", "EntryDate", "DocumentLanguageID")
         SELECT (SELECT coalesce(max(x."FamilyNOAID"), 0) FROM "tlnkFamilyNOA" x) + row_number() OVER (ORDER BY f."PrimaryLastName", f."FamilyID"),
-               f."FamilyID", coalesce(f."Spanish", false), coalesce(noadate, current_date), coalesce(eff, l.stop + coalesce(days, 0) * interval '1 day', current_date),
+               f."FamilyID", coalesce(lower(lg."NativeLanguage") = 'spanish', false), coalesce(noadate, current_date), coalesce(eff, l.stop + coalesce(days, 0) * interval '1 day', current_date),
                appeal, txt, just, coalesce(typ, 1), coalesce(printaddr, 1), f_init, f_denied, f_change, f_recert, f_det, f_term, f_pay, f_delinq, f_ref, f_inel,
                f_rcpt, f_reqchg, f_check, false, false, false, false, given, givedate, certified, mailed, other, otherdesc, tracking,
                false, false, false, false, false, false, false, false, false,
-               (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1), usr, now()
+               (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1), usr, now(), f."DocumentLanguageID"
         FROM (SELECT DISTINCT ON (u.fam) u.fam, u.stop FROM unnest(fams, stops) u(fam, stop)) l JOIN "tblFamily" f ON f."FamilyID" = l.fam
+        LEFT JOIN "tlkpNativeLanguage" lg ON lg."NativeLanguageID" = f."DocumentLanguageID"
         RETURNING *),
     doc AS (INSERT INTO "tlnkFamilyNOARequiredDocument" ("FamilyNOAID", "RequiredDocumentID")
             SELECT ins."FamilyNOAID", d::int FROM ins, unnest(string_to_array(docs, ',')) d WHERE trim(d) <> '' RETURNING 1)
