@@ -632,17 +632,40 @@ Public Class ReportsCTests
             If c(2) = "5" AndAlso c(3) = "Determination" Then Assert.Contains("(Handler " & T & ")", file)
         Next
     End Sub
-    ''' <summary>Bulk DALLAFEN notices (type 2) in the layouts the option FamilyNOAFormatDALLAFEN picks: the Consortium layout (3)
-    ''' and the standard layouts (5) of a denial (ST111) and a change (ST114), each printing the family's notice.</summary>
+    ''' <summary>Bulk DALLAFEN notices (type 2) in the layouts the option FamilyNOAFormatDALLAFEN picks: the Consortium layout (3),
+    ''' the standard layouts (5) of a denial (ST111) and a change (ST114) and VALSATRO's approval (11, ST112), each printing the family's notice.</summary>
     <Theory>
     <InlineData("3", "Change")>
     <InlineData("5", "Denied")>
     <InlineData("5", "Change")>
+    <InlineData("11", "InitialApproval")>
     Public Sub J160_BulkNoticesInTheDALLAFENLayouts(format As String, action As String)
         Dim file = WithOption("FamilyNOAFormatDALLAFEN", format, Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
             "FamilyNOATypeID", "2", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
             "ShowTerminated", "0", "NOADate", "03/31/2026", "GivenDate", "03/31/2026", "NOAText", "Notice " & T, action, "true", "Mailed", "true"))
         AssertPdf(file, "Pat Fam" & T)
+    End Sub
+
+    ''' <summary>The standard DALLAFEN referral (ST1-09) and ineligibility (ST1-16) letters greet the parent by name.</summary>
+    <Theory>
+    <InlineData("Referral", "\(Dear\) Tj ET\s+BT [^(]*\(Pat Fam{T}\) Tj")>
+    <InlineData("Ineligibility", "\(Dear Pat Fam{T}, \) Tj")>
+    Public Sub J160_DALLAFENLettersGreetTheParent(action As String, greeting As String)
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1").ToString()
+        Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 2, ""InitialApproval"" = false, """ & action & """ = true WHERE ""FamilyNOAID"" = " & noa)
+        Assert.Matches(greeting.Replace("{T}", T), WithOption("FamilyNOAFormatDALLAFEN", "5", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)))
+    End Sub
+
+    ''' <summary>A bulk notice of a family whose document language is Spanish prints in Spanish and keeps the language, as the Add screen does.</summary>
+    <Fact>
+    Public Sub J160_BulkNoticeInTheFamilysDocumentLanguage()
+        Dim spanish = Sql("INSERT INTO ""tlkpNativeLanguage"" (""NativeLanguage"") VALUES ('Spanish') RETURNING ""NativeLanguageID""").ToString()
+        Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = " & spanish & " WHERE ""FamilyID"" = " & Fam)
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "7", Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
+            "FamilyNOATypeID", "1", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
+            "ShowTerminated", "0", "NOADate", "03/31/2026", "GivenDate", "03/31/2026", "NOAText", "Lang " & T, "InitialApproval", "true", "Mailed", "true")),
+            "1.A. Solicitud de servicios")
+        Assert.Equal(spanish, Sql("SELECT ""DocumentLanguageID"" FROM ""tlnkFamilyNOA"" WHERE ""NOAText"" = 'Lang " & T & "'").ToString())
     End Sub
 
     ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
