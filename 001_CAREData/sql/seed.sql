@@ -30,6 +30,9 @@ INSERT INTO "aspnet_UsersInRoles" ("UserId", "RoleId") VALUES ('c4a8e3f2-5b1d-4e
 -- Version, Patch and HotFix equal the site's appSettings Version, Patch and Hotfix.
 INSERT INTO "tblSystemSetup" ("Field", "Value") VALUES
     ('Version', '8.0'), ('Patch', '0'), ('HotFix', '0'), ('LicenseNo', '00002-00000000000-DGI-0');
+-- The document languages that the family's case information offers (codes 00 and 01, CAREDataRepository.NativeLanguages);
+-- the notices take 56 for Spanish (FamilyNOAController).
+INSERT INTO "tlkpNativeLanguage" ("NativeLanguageID", "NativeLanguage", "NativeLanguageCode") VALUES (1, 'English', '00'), (56, 'Spanish', '01');
 
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue") VALUES
     (1, 'ApplicationTitle', 'CARE'), (2, 'EnableStrongPasswords', 'False'), (3, 'SaveDataNotification', '0'),
