@@ -5,6 +5,9 @@
 -- The licence number is the vendor's expired number with no seats (the code reports it expired).
 
 INSERT INTO "tblAgency" ("AgencyID", "AgencyName") VALUES (1, 'Child Care Agency');
+-- Its image row as the Agency screen's save writes it with no logo or signatures uploaded (a one-byte array each).
+INSERT INTO "tblAgencyImage" ("AgencyID", "ImageType", "Signature1Type", "Signature2Type", "Image", "Signature1", "Signature2")
+VALUES (1, 'application/octet-stream', 'application/octet-stream', 'application/octet-stream', '\x00', '\x00', '\x00');
 INSERT INTO "tlkpDivision" ("DivisionID", "Division", "DivisionCode", "ReferenceNumberRequired", "Inactive") VALUES (1, 'Main', 'MAIN', false, false);
 INSERT INTO "tlkpGroup" ("GroupID", "GroupName", "DisplayLicenseExpirationNotice") VALUES (1, 'Administrator', true);
 
