@@ -1515,7 +1515,8 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailState" ELSE f."State" END,
            CASE WHEN "criFamilyAddress" = 2 AND f."MailAddress1" IS NOT NULL THEN f."MailZipCode" ELSE f."ZipCode" END,
            c."LastName" || ', ' || c."FirstName", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", sp."FirstName" || ' ' || sp."LastName",
-           a."DepartmentPhone", a."DepartmentExtension", a."FaxNumber", pg."DisplayCode", h.variable, s."StopDate", d."MonthStop"::timestamp,
+           a."DepartmentPhone", a."DepartmentExtension", a."FaxNumber", pg."DisplayCode", h.variable,
+           coalesce(s."StopDate", '9999-12-31'), d."MonthStop"::timestamp, -- SchedStopDate: an open schedule ends on the last date there is
            extract(month FROM d."MonthStart")::int, extract(year FROM d."MonthStart")::int, h.r[1], h.r[2], h.r[3], h.r[4], h.r[5], h.r[6], h.r[7],
            h.weekly, s."Premium", c."ConcurrentCare", coalesce(fee."FullTimeFee"::numeric, 0) + coalesce(fee."PartTimeFee"::numeric, 0) > 0,
            g2."ProgramGroupCode", coalesce(g2."ProgramGroupCode" = 'PDPS', false),
@@ -1553,7 +1554,7 @@ $$;
 
 -- The agencies' own attendance sheets (the layouts that the TimeSheetReportFormat option picks) print the days of the
 -- default sheet: each is srptTimeSheet_Default under the name that its layout's branch calls, with the same criteria
--- (one row a sheet, its first day, for the layouts that lay the month out by day of the month).
+-- (one row a sheet, its first day, for the layouts that lay the month out by day of the month or print a sheet a row).
 DO $$ DECLARE n text; BEGIN
     FOREACH n IN ARRAY ARRAY['srptTimeSheet_Calendar', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_TALREVANBridge', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_ELRATIA',
         'srptTimeSheet_Lordavel', 'srptTimeSheet_Beanstalk', 'srptTimeSheet_4CsRenroRio_CenterBased', 'srptTimeSheet_VALSATRO', 'srptTimeSheet_GARLAVIO',
@@ -1572,7 +1573,7 @@ DO $$ DECLARE n text; BEGIN
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0,
     "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
-RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") r) t WHERE %s ORDER BY %s t.n $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN')
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") r) t WHERE %s ORDER BY %s t.n $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_Calendar', 'srptTimeSheet_SELVITOR')
             THEN '(r)."CalendarDate" = date_trunc(''month'', (r)."CalendarDate")' ELSE 'true' END,
             -- each layout's groups, outermost first, then the default sheet's own order
             CASE WHEN n IN ('srptTimeSheet_Beanstalk', 'srptTimeSheet_PELRELIA', 'srptTimeSheet_WelvorixCollege', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_TALREVAN')
