@@ -346,6 +346,40 @@ Public Class ReportsATests
         End Try
     End Sub
 
+    ''' <summary>Issue 81: the child's March sheets in the layout that TimeSheetReportFormat chooses.</summary>
+    Private Function MarchSheets(format As String) As String
+        Dim file As String = Nothing
+        ChildProviderData.WithOption("TimeSheetReportFormat", format,
+            Sub() file = Report("/Reports/AttendanceSheetReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026",
+                                "StopDate", "03/31/2026", "DueDate", "04/05/2026"))
+        Return file
+    End Function
+
+    ''' <summary>Issue 81: NORRARA takes the logo of the row's agency from the agencies' images: it prints on the seed's agency,
+    ''' whose image row the seed holds as the Agency screen saves it.</summary>
+    <Fact>
+    Public Sub J108_TheLogoLayoutPrintsOnTheSeedsAgency()
+        AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
+    End Sub
+
+    ''' <summary>Issue 81: ZENLELIX prints the sheet of a schedule without a stop date, without the line that the referral ends.</summary>
+    <Fact>
+    Public Sub J108_ZenlelixPrintsAScheduleWithoutAStopDate()
+        Sql("UPDATE ""tblSchedule"" SET ""StopDate"" = NULL WHERE ""ScheduleID"" = " & Sch)
+        Dim file = MarchSheets("12")
+        AssertPdf(file, "Kim Kid" & T)
+        Assert.DoesNotContain("THIS REFERRAL WILL END ON", file)
+    End Sub
+
+    ''' <summary>Issue 81: the layouts that print a sheet a row get a row a sheet, so the child's March prints once, not once a day:
+    ''' ZENLELIX (srptTimeSheet_Calendar, with Calendar and BrileBex) and SELVITOR (srptTimeSheet_SELVITOR, with GARBEMEX).</summary>
+    <Theory>
+    <InlineData("12", "Kim Kid{T}")>
+    <InlineData("4", "Town{T}, CA 95000")>
+    Public Sub J108_TheSheetLayoutsPrintEachSheetOnce(format As String, text As String)
+        Assert.Equal(1, Regex.Matches(MarchSheets(format), "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)
+    End Sub
+
     <Fact>
     Public Sub J108_TheCriteriaFillTheDueDateAndTheProgramGroupsFormat()
         Dim screen = Page("/Reports/AttendanceSheetReport")
