@@ -321,6 +321,15 @@ Public Class ReportsBTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub J209_SpanishCertificatePrintsThroughTheProviderNOAReport()
+        ' A saved certificate with Spanish ticked prints its Spanish layout (CertificateFormat 1) on the provider NOA page.
+        Own()
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Sql("UPDATE ""tcertCertificate"" SET ""Spanish"" = true WHERE ""CertificateID"" = " & certificate)
+        AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReportSingle", "CertificateID=" & certificate), "Este acuerdo no es transferible|Kim Kid{T}")
+    End Sub
+
     ''' <summary>A world of our own whose family has a fee schedule of its own (the full-time and part-time fees of its size) and the fee type.</summary>
     Private Sub OwnFees(feeType As Integer, fullTime As String, partTime As String)
         Own()

@@ -91,6 +91,7 @@ Public Class ProviderNOAReportController
         ParamList.Add(New System.Data.SqlClient.SqlParameter("_CertificateBarcode", CAREDataRepository.GetSystemOption("CertificateBarcode")))
         ParamList.Add(New System.Data.SqlClient.SqlParameter("_CertificateHideScheduleStop", CAREDataRepository.GetSystemOption("CertificateHideScheduleStop")))
         ParamList.Add(New System.Data.SqlClient.SqlParameter("_ReportTitle", CAREDataRepository.GetSystemOption("ReportTitle")))
+        ParamList.Add(New System.Data.SqlClient.SqlParameter("_Language", "Spanish"))
 
 
         ParamList.Add(New System.Data.SqlClient.SqlParameter("_IncludeAllChildren", certificateRecord.IncludeAllChildren))
