@@ -408,6 +408,18 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J194_PaymentStatementSumsEachFamilysSubTotalFeesAndTotal()
+        ' A second family at the provider, paid April's 550 with no fee: the provider and the month print 600 + 550 less 50 = 1100.
+        Sql("DO $$ DECLARE f2 int := (SELECT max(""FamilyID"") + 1 FROM ""tblFamily""); k2 int := (SELECT max(""ChildID"") + 1 FROM ""tblChild""); BEGIN " &
+            "INSERT INTO ""tblFamily"" SELECT (jsonb_populate_record(x, jsonb_build_object('FamilyID', f2, 'PrimaryLastName', 'Fam" & T & "b'))).* FROM ""tblFamily"" x WHERE ""FamilyID"" = " & Fam & "; " &
+            "INSERT INTO ""tblChild"" SELECT (jsonb_populate_record(x, jsonb_build_object('ChildID', k2, 'FamilyID', f2))).* FROM ""tblChild"" x WHERE ""ChildID"" = " & Kid & "; " &
+            "INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(x, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + row_number() OVER (), " &
+            "'FamilyID', f2, 'ChildID', k2))).* FROM ""tblAPLedger"" x WHERE ""ProviderID"" = " & Prov & " AND ""VoucherID"" = 7002; END $$")
+        Assert.Matches("(?s)1100\.0000 -50\.0000 1150\.0000 .*1100\.0000 -50\.0000 1150\.0000", ReportsATests.Texts(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport",
+                       "ReportFormat=3&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026")))
+    End Sub
+
+    <Fact>
     Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
         ' The division's header is opened from the report's page and saved with its form.
         Dim header = CallForm(Site, Site.GetPage("/Reports/PersonalRightsReport"), "ModifyHeader", "id", "1")

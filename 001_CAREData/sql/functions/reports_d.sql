@@ -1235,6 +1235,8 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."SpecialistID", pr."ProgramCode", date_trunc('month', (x.l)."LedgerDate"), p."ProviderName", p."ProviderID", 7, f."FamilyID", 10, c."ChildID"
 $$;
 
+-- The layout adds up, at each family's header, FamilyTotal as its sub-total, FamilyFees as its fees and GrandTotal as its
+-- total: so each is the family's figure in the month.
 CREATE OR REPLACE FUNCTION "srptPaymentInvoice_Voucher_ChildCarePaymentStatement"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criServiceStartDate" timestamp DEFAULT NULL, "criServiceStopDate" timestamp DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
     "criMethodOfPayment" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criProviderTypeID" text DEFAULT NULL,
@@ -1253,8 +1255,8 @@ LANGUAGE sql STABLE AS $$
     SELECT a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", p."ProviderID", p."ProviderName",
            coalesce(p."PayeeName", p."ProviderName"), p."Address1", p."City", p."State", p."ZipCode", concat_ws(' - ', pt."ProviderType", p."ProviderID"::text),
            p."ProviderAPID", to_char(v.m, 'FMMonth YYYY'), f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", c."ChildID",
-           c."LastName" || ', ' || c."FirstName", v.t, sum(v.t) OVER (PARTITION BY v.prov, v.m, v.fam), sum(v.fee) OVER (PARTITION BY v.prov, v.m, v.fam),
-           sum(v.t + v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.t) OVER (PARTITION BY v.prov, v.m),
+           c."LastName" || ', ' || c."FirstName", v.t, sum(v.t + v.fee) OVER (PARTITION BY v.prov, v.m, v.fam), sum(v.fee) OVER (PARTITION BY v.prov, v.m, v.fam),
+           sum(v.t + v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.fee) OVER (PARTITION BY v.prov, v.m), sum(v.t) OVER (PARTITION BY v.prov, v.m, v.fam),
            (SELECT count(DISTINCT y.kid) FROM v y WHERE y.prov = v.prov AND y.m = v.m), (SELECT count(DISTINCT y.fam) FROM v y WHERE y.prov = v.prov AND y.m = v.m),
            (SELECT count(DISTINCT y.prov) FROM v y)
     FROM v JOIN "tblProvider" p ON p."ProviderID" = v.prov
