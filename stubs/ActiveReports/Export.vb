@@ -67,7 +67,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
         End Function
 
         ' The left or the right end of what an item draws.
-        Private Shared Function Edge(it As PageItem, right As Boolean) As Single
+        Friend Shared Function Edge(it As PageItem, right As Boolean) As Single
             Select Case it.Kind
                 Case ItemKind.Text
                     Dim x = TextLeft(it)

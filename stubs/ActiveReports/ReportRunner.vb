@@ -507,7 +507,15 @@ Namespace GrapeCity.ActiveReports
                 If Not c.Visible OrElse (clipped AndAlso (s.Height = 0 OrElse c.Top > s.Height + 0.001F)) Then Continue For
                 If TypeOf c Is PageBreak Then band.Breaks.Add(c.Top)
                 Dim grow As Single = 0
-                laid.Add(Tuple.Create(c, ControlItems(c, grow), grow))
+                Dim items = ControlItems(c, grow)
+                ' A control with a background colour paints it over the section's text drawn before it: a text all under it goes.
+                If Paints(c) Then
+                    For Each t In laid
+                        t.Item2.RemoveAll(Function(it) it.Kind = ItemKind.Text AndAlso Export.Pdf.Section.PdfExport.Edge(it, False) >= c.Left - 0.001F AndAlso
+                            Export.Pdf.Section.PdfExport.Edge(it, True) <= c.Left + c.Width + 0.001F AndAlso it.Y >= c.Top - 0.001F AndAlso it.Y + it.H <= c.Top + c.Height + grow + 0.001F)
+                    Next
+                End If
+                laid.Add(Tuple.Create(c, items, grow))
             Next
             ' A control that grows pushes down the controls below it.
             Dim shift As New Dictionary(Of ARControl, Single)
@@ -528,6 +536,14 @@ Namespace GrapeCity.ActiveReports
             If Not clipped Then band.Height = Math.Max(band.Height, bottom)
             If s.CanShrink Then band.Height = Math.Min(band.Height, bottom)
             Return band
+        End Function
+
+        ' Whether a control paints a background: a background-color in its style, or a BackColor, other than transparent.
+        Private Shared Function Paints(c As ARControl) As Boolean
+            Dim style = If(TryCast(c, TextBox)?.Style, If(TryCast(c, Label)?.Style, If(TryCast(c, CheckBox)?.Style, TryCast(c, ReportInfo)?.Style)))
+            Dim back = If(TypeOf c Is TextBox, DirectCast(c, TextBox).BackColor, If(TypeOf c Is Shape, DirectCast(c, Shape).BackColor, Nothing))
+            Dim css = ReportText.Css(style, "background-color")
+            Return back.A > 0 OrElse Not (String.IsNullOrEmpty(css) OrElse css.Equals("Transparent", StringComparison.OrdinalIgnoreCase))
         End Function
 
         Private Sub Bind(c As ARControl)

@@ -229,6 +229,14 @@ Public Class ReportsCTests
                          "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"), "Room " & T, "Kid" & T & ", Kim")
     End Sub
     <Fact>
+    Public Sub J179_SelvaVexClassroomFooterCoversItsWriteInNames()
+        ' The SelvaVex layout's classroom footer covers each write-in row's name with a white box: our child's name prints once, in its row.
+        Dim file = WithOption("HourlyChildCountFormat", "2", Function() Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(),
+                              "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"))
+        Assert.Single(RegularExpressions.Regex.Matches(file, "\(Kid" & T & ", Kim\) Tj"))
+    End Sub
+
+    <Fact>
     Public Sub J179_TwoProvidersOnOneDayPrintUnderThatDay()
         ' Provider {T}b's classroom has our child on the same days: the standard layout prints Monday's classrooms of both providers, then Tuesday's.
         Sql("DO $$ DECLARE s int := (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ProviderID"" = " & Prov & "); p2 int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); " &
