@@ -900,7 +900,12 @@ Public Class ChildProviderScreenTests
             Dim bracket As New AgeBracket With {.Name = "School age " & TestData.UniqueText(), .MinAge = 7, .MaxAge = 13}
             db.AgeBrackets.AddObject(bracket)
             db.SaveChanges()
-            db.Providers.Single(Function(p) p.ID = providerID).RateBookID = book.ID
+            Dim provider = db.Providers.Single(Function(p) p.ID = providerID)
+            provider.RateBookID = book.ID
+            ' The sync's check wants a market rate above the book's (part-time care, the bracket the child is in on the start).
+            provider.RMRDescription = New RMRDescription With {.Name = "RMR " & TestData.UniqueText()}
+            db.RegionalMarketRates.AddObject(New RegionalMarketRate With {.RMRDescription = provider.RMRDescription, .EffectiveDate = #1/1/2026#,
+                                             .ProviderTypeID = provider.ProviderTypeID.Value, .AgeBracket = bracket, .CareTimeID = 2, .RateType = rateType, .Rate = 300})
             db.SaveChanges()
             rateTypeID = rateType.ID
             detailID = detail.ID
@@ -921,15 +926,16 @@ Public Class ChildProviderScreenTests
             ChildProviderData.WithOption("ScheduleAgeBracket", "1",
                 Sub() Assert.Contains("The child will turn age 7 on 1/2/2027.", Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID)))
             ChildProviderData.WithOption("SyncScheduleRateBook", "1",
-                Sub() Site.Post("/CaseManagement/Schedule/Update/" & scheduleID, "ChildID", childID.ToString(), "ProviderID", providerID.ToString(), "ProviderName", "", "ProviderPaymentNotes", "", "StartDate", "01/01/2027",
+                Sub() Site.Post("/CaseManagement/Schedule/Update/" & scheduleID, "ChildID", childID.ToString(), "ProviderID", providerID.ToString(), "ProviderName", "", "ProviderPaymentNotes", "", "StartDate", "01/02/2027",
                                 "StopDate", "06/30/2027", "PrimaryProvider", "true", "IncludeInProjection", "true", "IncludeInFamilyFee", "true", "UpdateChildEnrolledDate", "0"))
             Using db As New CAREEntities
                 Assert.Equal({"275.0000/150.0000", "275.0000/150.0000"}, db.ScheduleDetails.Where(Function(d) d.Schedule.ID = scheduleID).ToList().
                              Select(Function(d) d.FullTimeRate.Value.ToString("0.0000") & "/" & d.PartTimeRate.Value.ToString("0.0000")).ToArray())
             End Using
         Finally
-            ' The age bracket is the whole agency's: removed.
+            ' The age bracket is the whole agency's: removed, with its market rate.
             Using db As New CAREEntities
+                db.RegionalMarketRates.DeleteObject(db.RegionalMarketRates.Single(Function(m) m.AgeBracketID = bracketID))
                 db.AgeBrackets.DeleteObject(db.AgeBrackets.Single(Function(b) b.ID = bracketID))
                 db.SaveChanges()
             End Using

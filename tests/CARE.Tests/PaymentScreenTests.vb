@@ -409,6 +409,35 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
+    ''' <summary>Issue 84 case 1: with PreventChangesPostPaymentSubmit on, a schedule whose payments were posted keeps its stop date
+    ''' after them, as one with queued payments does.</summary>
+    <Fact>
+    Public Sub PostedPaymentsHoldTheSchedulesStopDate()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        c.Post()
+        ChildProviderData.WithOption("PreventChangesPostPaymentSubmit", "True",
+            Sub() Assert.Contains("Stop date must be on or after the latest service date for all payments made for this schedule.",
+                                  Site.Post("/CaseManagement/Schedule/Update/" & c.Schedule, "ChildID", c.Child, "ProviderID", c.Provider, "StopDate", "10/15/2026")))
+        Assert.Equal(DBNull.Value, PaymentCase.Scalar($"SELECT ""StopDate"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = {c.Schedule}"))
+    End Sub
+
+    ''' <summary>Issue 84 case 3: with SyncScheduleRateBook on, a schedule whose rate-book rate (60 a day) is above the RMR (45) is
+    ''' not saved, and its rows keep their rate.</summary>
+    <Fact>
+    Public Sub TheRateBookSyncRefusesARateAboveTheRMR()
+        Dim c = PaymentCase.Create()
+        PaymentCase.Scalar($"WITH b AS (INSERT INTO ""tblRateBook"" (""ProviderID"", ""RateBookName"") VALUES ({c.Provider}, 'B') RETURNING ""RateBookID""),
+            d AS (INSERT INTO ""tblRateBookDetail"" (""RateBookID"") SELECT ""RateBookID"" FROM b RETURNING ""RateBookDetailID""),
+            r AS (INSERT INTO ""tblRateBookDetailRate"" (""RateBookDetailID"", ""EffectiveDate"", ""StartAge"", ""StopAge"", ""RateTypeID"", ""FullTimeRate"", ""PartTimeRate"")
+                  SELECT ""RateBookDetailID"", '2026-01-01', 0, 13, ""RateTypeID"", 60, 40 FROM d, ""tlkpRateType"" WHERE ""RateType"" = 'Daily')
+            UPDATE ""tblScheduleDetail"" SET ""RateBookDetailID"" = (SELECT ""RateBookDetailID"" FROM d) WHERE ""ScheduleID"" = {c.Schedule}")
+        ChildProviderData.WithOption("SyncScheduleRateBook", "1",
+            Sub() Assert.Contains("This schedule has one or more rate book detail entries in excess of the Regional Market Rate.",
+                                  Site.Post("/CaseManagement/Schedule/Update/" & c.Schedule, "ChildID", c.Child, "ProviderID", c.Provider, "StartDate", "10/01/2026", "ProviderPaymentNotes", "")))
+        Assert.Equal(50D, CDec(PaymentCase.Scalar($"SELECT ""FullTimeRate"" FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = {c.Schedule}")))
+    End Sub
+
     ''' <summary>A form's fields that carry a value, as the browser posts them.</summary>
     Private Shared Function FormFields(form As String) As String
         Return String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).

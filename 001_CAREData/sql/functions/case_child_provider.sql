@@ -336,18 +336,22 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- ScheduleRepository.PaymentSubmitted / PaymentSubmittedForSched: whether payments of the schedule are queued
--- (tblProviderPaymentQueue); for a stop date, 3 when one runs past it, 1 when there are payments, else 0.
+-- (tblProviderPaymentQueue) or posted and not void (tblAPLedger); for a stop date, 3 when one runs past it, 1 when
+-- there are payments, else 0.
 CREATE OR REPLACE FUNCTION "SchedulePaymentSubmitted"("criScheduleID" integer DEFAULT NULL)
 RETURNS boolean
 LANGUAGE sql STABLE AS $$
     SELECT EXISTS (SELECT 1 FROM "tblProviderPaymentQueue" q WHERE q."ScheduleID" = "criScheduleID")
+        OR EXISTS (SELECT 1 FROM "tblAPLedger" l WHERE l."ScheduleID" = "criScheduleID" AND NOT l."Void")
 $$;
 
 CREATE OR REPLACE FUNCTION "Schedule_ValidatePayment"("criScheduleID" integer DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
 RETURNS smallint
 LANGUAGE sql STABLE AS $$
-    SELECT CASE WHEN EXISTS (SELECT 1 FROM "tblProviderPaymentQueue" q WHERE q."ScheduleID" = "criScheduleID" AND q."StopDate" > "criStopDate") THEN 3
-                WHEN EXISTS (SELECT 1 FROM "tblProviderPaymentQueue" q WHERE q."ScheduleID" = "criScheduleID") THEN 1 ELSE 0 END::smallint
+    WITH p AS (SELECT q."StopDate" FROM "tblProviderPaymentQueue" q WHERE q."ScheduleID" = "criScheduleID"
+               UNION ALL SELECT l."StopDate" FROM "tblAPLedger" l WHERE l."ScheduleID" = "criScheduleID" AND NOT l."Void")
+    SELECT CASE WHEN EXISTS (SELECT 1 FROM p WHERE p."StopDate" > "criStopDate") THEN 3
+                WHEN EXISTS (SELECT 1 FROM p) THEN 1 ELSE 0 END::smallint
 $$;
 
 -- ScheduleRepository's attendance-sheet notice and check: how many time sheets were made for the schedule (those
@@ -930,15 +934,27 @@ LANGUAGE sql STABLE AS $$
                      ORDER BY cs."StartDate" DESC NULLS LAST LIMIT 1), 0)
 $$;
 
--- ScheduleController.ValidateRMRByScheduleSyncRateBook: how many of the schedule's working-copy rows are above the
--- RMR in effect on the date (as Schedule_ValidateRMR finds them).
+-- ScheduleRMRValidator, before the schedule's update syncs its rows with the rate book (Schedule_SyncRateBook): the state
+-- of the schedule's rate-book rows at the rates the sync gives them, against the RMR in effect on the date (as
+-- Schedule_ValidateRMR finds it): 1 when a row has no RMR set up, 2 when one is above it, else 0. The sync is tried and
+-- undone.
 CREATE OR REPLACE FUNCTION "Schedule_SyncRateBook_RMRValidate"("criScheduleID" integer DEFAULT NULL, "criChildAge" numeric DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL)
 RETURNS integer
-LANGUAGE sql STABLE AS $$
-    SELECT count(*)::integer FROM "tblSchedule" s,
-        LATERAL "Schedule_ValidateRMR"(s."ScheduleID", s."ChildID", s."ProviderID", NULL, "criEffectiveDate", "criEffectiveDate", NULL, NULL, false, true) v
-    WHERE s."ScheduleID" = "criScheduleID" AND v."AboveRMR"
+LANGUAGE plpgsql AS $$
+DECLARE
+    state integer;
+BEGIN
+    PERFORM "Schedule_SyncRateBook"("criScheduleID", "criChildAge", "criEffectiveDate");
+    SELECT CASE WHEN bool_or(v."BaseRMR" IS NULL) THEN 1 WHEN bool_or(v."AboveRMR") THEN 2 ELSE 0 END INTO state
+    FROM "tblSchedule" s
+    CROSS JOIN LATERAL "Schedule_ValidateRMR"(s."ScheduleID", s."ChildID", s."ProviderID", NULL, "criEffectiveDate", "criEffectiveDate", NULL, NULL, false, false) v
+    JOIN "tblScheduleDetail" d ON d."ScheduleDetailID" = v."ScheduleDetailID"
+    WHERE s."ScheduleID" = "criScheduleID" AND d."RateBookDetailID" IS NOT NULL;
+    RAISE EXCEPTION USING ERRCODE = 'assert_failure';
+EXCEPTION WHEN assert_failure THEN
+    RETURN coalesce(state, 0);
+END
 $$;
 
 -- ScheduleRepository.ValidateRMRBySchedule_SetCoPay: on the rows above the RMR (working copy when criTemp) the
