@@ -499,7 +499,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal("90.00", Value(Site.Post(Regex.Match(edit, "<form method=""post"" action=""([^""]*)""").Groups(1).Value, fields), "total"))
     End Sub
     ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
-    ''' which calculates the family's fees (84.00 in March) into the fee results as the fee entry's calculation does.</summary>
+    ''' which projects the family's fees (84.00 in March) as the projection without it does, and leaves the fee entry's results.</summary>
     <Fact>
     Public Sub J084_ProjectionWithTheMOTCalculationCalculatesTheFees()
         Dim d As New AttendanceFeeData
@@ -516,7 +516,8 @@ Public Class AttendanceFeeScreenTests
                 If before(i) IsNot Nothing Then AttendanceFeeData.Execute("INSERT INTO ""tlkpOption"" (""OptionName"", ""OptionValue"") VALUES (@p0, @p1)", options(i), before(i))
             Next
         End Try
-        Assert.Equal(84D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0 AND ""StartDate"" < '2025-04-01'", d.FamilyID)))
+        Assert.Equal(84D, CDec(AttendanceFeeData.Scalar("SELECT sum(""Total"") FROM ""tblFamilyFeeProjectionResult"" WHERE ""FamilyID"" = @p0 AND ""StartDate"" < '2025-04-01'", d.FamilyID)))
+        Assert.Equal(0L, AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblFamilyFeeResult"" WHERE ""FamilyID"" = @p0", d.FamilyID))
     End Sub
 End Class
 

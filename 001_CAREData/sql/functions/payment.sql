@@ -164,15 +164,17 @@ RETURNS integer LANGUAGE sql AS $$
 $$;
 
 -- The MOT calculation (option EnableMOTCalculation 1, FamilyFeeEntryRepository.Calculate_MOT): spCalc's calculation with
--- the same criteria, but no previously-billed criterion (all fees, billed before or not).
+-- the same criteria, but no previously-billed criterion (all fees, billed before or not). Its one caller is the fee
+-- projection (CalculateProjectedFees_9600), whose criOption 3 is the projection: spCalc's option 5.
 CREATE OR REPLACE FUNCTION "spCalc_MOT"("criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criDivisionID" integer DEFAULT NULL,
     "criProgramID" integer DEFAULT NULL, "criSpecialistID" integer DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criOption" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL,
     "criUseAttendance" boolean DEFAULT NULL) RETURNS integer
 LANGUAGE sql AS $$
-    SELECT "spCalc"("criOption" => "criOption", "criFamilyID" => "criFamilyID", "criChildID" => "criChildID", "criDivisionID" => "criDivisionID",
-        "criProgramID" => "criProgramID", "criSpecialistID" => "criSpecialistID", "criStartDate" => "criStartDate", "criStopDate" => "criStopDate",
-        "criUserID" => "criUserID", "criProviderID" => "criProviderID", "criUseAttendance" => "criUseAttendance", "criPreviouslyBilled" => 2::smallint)
+    SELECT "spCalc"("criOption" => CASE "criOption" WHEN 3 THEN 5 ELSE "criOption" END, "criFamilyID" => "criFamilyID", "criChildID" => "criChildID",
+        "criDivisionID" => "criDivisionID", "criProgramID" => "criProgramID", "criSpecialistID" => "criSpecialistID", "criStartDate" => "criStartDate",
+        "criStopDate" => "criStopDate", "criUserID" => "criUserID", "criProviderID" => "criProviderID", "criUseAttendance" => "criUseAttendance",
+        "criPreviouslyBilled" => 2::smallint)
 $$;
 
 -- The schedules the list view selects (paying the family or starting nowhere, for its checks).
