@@ -1309,11 +1309,11 @@ Public Class Child
                 ' A current schedule flagged PrimaryProvider is preferred. The next query takes
                 ' the first current schedule of any kind as the fallback. Both queries apply the
                 ' same date filter, and each walks the Schedules collection separately.
-                Dim primarySchedule = Me.Schedules.AsQueryable.Where(Function(d) d.StartDate <= Date.Today Or d.StartDate = Nothing).Where(Function(d) d.StopDate >= Date.Today Or d.StopDate = Nothing).FirstOrDefault(Function(e) e.PrimaryProvider = True)
+                Dim primarySchedule = Me.Schedules.AsQueryable.Where(Function(d) d.StartDate <= Date.Today Or d.StartDate Is Nothing).Where(Function(d) d.StopDate >= Date.Today Or d.StopDate Is Nothing).FirstOrDefault(Function(e) e.PrimaryProvider = True)
                 ' This is the fallback when no current primary-provider schedule exists. It
                 ' applies the same date filter, and its first match is taken in collection order
                 ' with no sorting.
-                Dim firstSchedule = Me.Schedules.AsQueryable.Where(Function(d) d.StartDate <= Date.Today Or d.StartDate = Nothing).Where(Function(d) d.StopDate >= Date.Today Or d.StopDate = Nothing).FirstOrDefault()
+                Dim firstSchedule = Me.Schedules.AsQueryable.Where(Function(d) d.StartDate <= Date.Today Or d.StartDate Is Nothing).Where(Function(d) d.StopDate >= Date.Today Or d.StopDate Is Nothing).FirstOrDefault()
 
                 ' Example: if schedules A (not primary) and B (primary) are both current, B wins.
                 ' If only A is current, A wins. If none is current, currentSchedule is Nothing and

@@ -269,6 +269,15 @@ Public Class FamilyScreenTests
         Assert.Contains("Back list", Site.GetPage(Net.WebUtility.HtmlDecode(back)))
     End Sub
 
+    ''' <summary>Issue 84 case 4: with ProgramSource 2 (the schedules) the family dashboard shows a child's current program from
+    ''' its schedule that has no stop date.</summary>
+    <Fact>
+    Public Sub TheDashboardTakesTheProgramOfAnOpenEndedSchedule()
+        Dim c = PaymentCase.Create()
+        ChildProviderData.WithOption("ProgramSource", "2",
+            Sub() Assert.Contains("<td>" & c.Program & "</td><td>T" & c.Tag & "</td>", Site.GetPage("/CaseManagement/Family/Dashboard/" & c.Family)))
+    End Sub
+
     ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
     ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
     <Fact>
