@@ -454,14 +454,15 @@ WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'Pr
 
 -- The other security objects the code looks rights up by (FindObjectRights/FindAllObjectRights): the child's, family
 -- employment's, provider's, schedule's, attendance sheet's and program's subforms and fields, the payment queue's voucher
--- date and the reports' "all specialists" rights.
+-- date, the reports' "all specialists" rights and the data right by which a user's divisions apply (SecurityValidator
+-- .CheckDivisionRights: with it the user's divisions, without it the user's own).
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + row_number() OVER (), n, n, 1, n
 FROM unnest(ARRAY['ChildRaceForm', 'Child_subPaymentsForm', 'SSN', 'FamilyEmploymentScheduleForm', 'NewAttendanceSheetIDForm',
                   'ProviderLaserficheDocumentForm', 'ProviderLogNotesForm_SMS', 'ProviderOnScheduleForm', 'ProviderRMRForm',
                   'ProviderTaxID', 'ScheduleClassroomForm', 'ScheduleCopyForm', 'ScheduleRates', 'Schedule_subInvoiceForm',
                   'SetupProgramForm_ExtraFields', 'ProviderPaymentQueueVoucherDateForm', 'CaseloadReport_AllowAllSpecialists',
-                  'FamilyReport_AllowAllSpecialists', 'FamilyRecertificationReport_AllowAllSpecialists']) n
+                  'FamilyReport_AllowAllSpecialists', 'FamilyRecertificationReport_AllowAllSpecialists', 'DATA All Divisions']) n
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 
 INSERT INTO "tlnkSecurity" ("SecurityID", "GroupID", "ObjectID", "CanView", "CanAdd", "CanEdit", "CanDelete")

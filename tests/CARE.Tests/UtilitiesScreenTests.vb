@@ -188,6 +188,22 @@ Public Class UtilitiesScreenTests
         Assert.Matches("^\{""pswdStrength"":[1-9]", Site.Fill(Site.GetPage("/Utilities/User/Add"), "Password", "Passw0rd!x"))
     End Sub
 
+    ''' <summary>Issue 86 case 1: a user whose group holds the seeded right "DATA All Divisions" is refused a family of a division
+    ''' not set on the user, with the code's message, and sees it once the users screen gives the user that division.</summary>
+    <Fact>
+    Public Sub AUserSeesTheDivisionsSetOnTheUser()
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Site.Post("/Utilities/Security/GrantAll", "groupName", groupName)
+        Dim logon = NewUser(CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName)), Nothing)
+        Dim session = SignIn(logon, "Passw0rd1")
+        Dim divisionID = CInt(Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('T', 'Test', false, false) RETURNING ""DivisionID"""))
+        Dim family = "/CaseManagement/Family/Show/" & NewFamily(Nothing, divisionID)
+        Assert.Contains("You do not have permission to view data for families outside of your division.", Site.Fetch(session, family, Nothing))
+        Site.Post("/Utilities/User/UpdateDivisions/" & Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon).ToString(), "AllowedUserDivisions", "1," & divisionID)
+        Assert.DoesNotContain("You do not have permission", Site.Fetch(session, family, Nothing))
+    End Sub
+
     <Fact>
     Public Sub ARestrictedRightOnAFamilyTakesEffectForItsUser()
         Dim logon = NewUser(1, Nothing)
@@ -202,6 +218,9 @@ Public Class UtilitiesScreenTests
         Assert.Contains("<p id=""right"">Family " & familyID & ":", Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false")))
         Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
         Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
+        ' Issue 86 case 2: its save, refused, answers with the refusal, and nothing is saved.
+        Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Update/" & familyID, SiteFixture.Form("PrimaryLastName", "Changed")))
+        Assert.Equal("Family" & familyID, Sql("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", familyID))
         Site.Post("/Utilities/UserRestrictedRights/Update/" & familyID & "?parentId=" & userID, right("true"))
         Assert.DoesNotContain(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
         Site.Post("/Utilities/UserRestrictedRights/RightsDelete", "UserID", userID.ToString(), "ObjectTypeID", "0", "ID", familyID.ToString())
@@ -539,6 +558,8 @@ Public Class UtilitiesScreenTests
                              "DivisionID", "1", "DivisionAdmin", "false", "PasswordExpirationDays", "0", "ForcePasswordChange", "false", "Inactive", "false",
                              "SMSCaseloadOnly", "false", "Password", "Passw0rd1")
         Assert.Contains("<h2>User " & logon & "</h2>", page)
+        ' The seeded division, as the users screen's Divisions gives it (the administrators' group holds the right by which it applies).
+        Sql("INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") SELECT ""UserID"", 1 FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon)
         Return logon
     End Function
 

@@ -3,7 +3,7 @@
     <% If Model.ID = 0 Then %>
     <h2>Family</h2>
     <p><%= Html.ActionLink("Add a family", "Add", "Family", New With {.Area = "CaseManagement"}, Nothing) %></p>
-    <% Html.RenderAction("ShowSearch", "Family", New With {.Area = "CaseManagement"}) %>
+    <% If Request.HttpMethod = "GET" Then Html.RenderAction("ShowSearch", "Family", New With {.Area = "CaseManagement"}) ' Update's and Delete's answer for a family they may not find: ShowSearch answers GET only %>
     <% Else %>
     <% Html.RenderPartial("_FamilyHeader", Model) %>
     <%= Html.ValidationSummary() %>
