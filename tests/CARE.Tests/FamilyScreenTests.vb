@@ -842,6 +842,7 @@ Public Class FamilyScreenTests
     <Fact>
     Public Sub DivisionChangeKeepsTheDivisionHistory()
         Dim division = CInt(Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Moved to', false, false) RETURNING ""DivisionID"""))
+        Sql("INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (1, " & division & ")") ' the administrator's, as the users screen gives it
         Dim lastName = "Div" & TestData.UniqueText()
         Dim id = AddFamily(lastName)
         Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", "1")

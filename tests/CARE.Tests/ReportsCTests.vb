@@ -142,9 +142,9 @@ Public Class ReportsCTests
 
     <Fact>
     Public Sub J152_EnteredAndPostedReceiptsOfTheSameNumberPrintApart()
-        ' The family's receipts posted (in a division of its own), then 10.10 entered on 20 April under the ledger ID of the posted 61.
+        ' The family's receipts posted (in a division of its own, which the administrator is given), then 10.10 entered on 20 April under the ledger ID of the posted 61.
         Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
-        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam)
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam & "; INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (1, " & div & ")")
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", div.ToString(), "UserID", "1")
         Dim id = Sql("INSERT INTO ""tblCashReceiptResult"" (""CashReceiptID"", ""InvoiceID"", ""FamilyID"", ""ProgramID"", ""TransactionDate"", ""TransactionTypeID"", " &
                      """ReferenceNo"", ""PaymentAmount"", ""AppliedAmount"", ""UserID"") SELECT ""LedgerID"", ""InvoiceID"", ""FamilyID"", coalesce(""ProgramID"", 0), '2026-04-20', " &
@@ -176,9 +176,9 @@ Public Class ReportsCTests
 
     <Fact>
     Public Sub J158_TaxCertificateCountsThePaymentsPosted()
-        ' The family in a division of its own, its receipts (61 on 10 March, 62 on 10 April) posted from cash receipt entry.
+        ' The family in a division of its own (which the administrator is given), its receipts (61 on 10 March, 62 on 10 April) posted from cash receipt entry.
         Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
-        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam)
+        Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam & "; INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (1, " & div & ")")
         Site.Post("/FamilyFee/CashReceiptEntry/Post", "DivisionID", div.ToString(), "UserID", "1")
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tblCashReceiptResult"" WHERE ""FamilyID"" = " & Fam))
         For Each run In {"12/31/2026 123.0000", "03/31/2026 61.0000"}
