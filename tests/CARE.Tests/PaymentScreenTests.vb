@@ -412,14 +412,11 @@ Public Class PaymentScreenTests
     ''' <summary>Issue 86 case 3: payment entry offers a new payment line only to a user whose group may add payment entries.</summary>
     <Fact>
     Public Sub PaymentEntryOffersANewLineOnlyToAUserWhoMayAdd()
-        Dim groupName = "group" & TestData.UniqueText()
-        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
-        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
-        Dim groupID = AttendanceFeeData.Scalar("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName).ToString()
-        Dim entryForm = PaymentCase.Scalar("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'ProviderPaymentEntryForm'").ToString()
-        Assert.Contains("Add False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", entryForm, "propertyType", "Add", "GroupID", groupID))
         Dim users As New UtilitiesScreenTests(Site)
-        Dim session = users.SignIn(users.NewUser(CInt(groupID), Nothing), "Passw0rd1")
+        Dim groupID = users.NewGroupWithAllRights()
+        Dim entryForm = PaymentCase.Scalar("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'ProviderPaymentEntryForm'").ToString()
+        Assert.Contains("Add False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", entryForm, "propertyType", "Add", "GroupID", groupID.ToString()))
+        Dim session = users.SignIn(users.NewUser(groupID, Nothing), "Passw0rd1")
         Const newLine = "<input type=""submit"" value=""New payment line"" />"
         Assert.Contains(newLine, Site.GetPage(Area & "ProviderPaymentEntry?PPEntryView=1"))
         Assert.DoesNotContain(newLine, Site.Fetch(session, Area & "ProviderPaymentEntry?PPEntryView=1", Nothing))

@@ -105,10 +105,7 @@ Public Class UtilitiesScreenTests
 
     <Fact>
     Public Sub AGroupWithUsersIsNotDeleted()
-        Dim groupName = "group" & TestData.UniqueText()
-        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
-        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
-        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim groupID = NewGroupWithAllRights()
         Dim logon = NewUser(groupID, Nothing)
         Dim rights = Sql("SELECT count(*) FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0", groupID)
 
@@ -230,10 +227,7 @@ Public Class UtilitiesScreenTests
     ''' <summary>Issue 87: a user's page links the restricted rights only for a user whose group may view them (UserRestrictedRightsObj).</summary>
     <Fact>
     Public Sub TheUserPageOffersRestrictedRightsOnlyToAUserWhoMayViewThem()
-        Dim groupName = "group" & TestData.UniqueText()
-        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
-        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
-        Dim groupID = CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+        Dim groupID = NewGroupWithAllRights()
         Dim restricted = Sql("SELECT ""ObjectID"" FROM ""tlkpObject"" WHERE ""CARENETObjectName"" = 'UserRestrictedRightsForm'").ToString()
         Assert.Contains("View False", Site.Post("/Utilities/Security/ToggleProperty", "ObjectID", restricted, "propertyType", "View", "GroupID", groupID.ToString()))
         Dim session = SignIn(NewUser(groupID, Nothing), "Passw0rd1")
@@ -564,6 +558,14 @@ Public Class UtilitiesScreenTests
     End Sub
 
     ' ---- helpers ----
+
+    ''' <summary>A group made on the Utilities group screen and given every right on the security screen; its ID.</summary>
+    Friend Function NewGroupWithAllRights() As Integer
+        Dim groupName = "group" & TestData.UniqueText()
+        Site.Post("/Utilities/Group/NewGroup", "groupName", groupName, "DisplayLicenseExpirationNotice", "false")
+        Assert.Equal("True", Site.Post("/Utilities/Security/GrantAll", "groupName", groupName))
+        Return CInt(Sql("SELECT ""GroupID"" FROM ""tlkpGroup"" WHERE ""GroupName"" = @p0", groupName))
+    End Function
 
     ''' <summary>A user made on the Utilities user screen, with password Passw0rd1; its logon.</summary>
     Friend Function NewUser(groupID As Integer, email As String) As String
