@@ -390,11 +390,12 @@ Public Class ChildProviderScreenTests
         Dim rateTypeID, regularID, providerTypeID, descriptionID, careTimeID As Integer
         Dim bracketID As Byte
         Using db As New CAREEntities
-            Dim rateType As New RateType With {.Name = "Weekly " & TestData.UniqueText()}
+            ' The first rate type where there is one: its ID fits the byte that QuickPickScheduleRateBook takes (the report tests' data worlds add one each).
+            Dim rateType = If(db.RateTypes.OrderBy(Function(r) r.ID).FirstOrDefault(), New RateType With {.Name = "Weekly " & TestData.UniqueText()})
+            If rateType.ID = 0 Then db.RateTypes.AddObject(rateType)
             Dim description As New RMRDescription With {.Name = "County " & TestData.UniqueText()}
             Dim bracket As New AgeBracket With {.Name = "0-13", .MinAge = 0, .MaxAge = 13}
             Dim careTime As New CareTime With {.Name = "Full time", .Code = "F", .HoursStart = 30, .HoursStop = 60}
-            db.RateTypes.AddObject(rateType)
             db.RMRDescriptions.AddObject(description)
             db.AgeBrackets.AddObject(bracket)
             db.CareTimes.AddObject(careTime)
