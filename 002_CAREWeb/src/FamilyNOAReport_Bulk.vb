@@ -143,7 +143,7 @@ Public Class FamilyNOAReport_Bulk
                 End Select
             Case 2
                 Select Case noaFormatDALLAFEN
-                    Case Enumerations.FamilyNOAReport_DALLAFEN_Format.TALREVAN
+                    Case Enumerations.FamilyNOAReport_DALLAFEN_Format.TALREVAN, Enumerations.FamilyNOAReport_DALLAFEN_Format.VALSATRO
                         ' The check boxes are separate Ifs, not an ElseIf chain, so their order
                         ' decides the result. When a row has several flags, the later block
                         ' replaces the earlier choice. For example, Change plus Ineligibility
@@ -170,6 +170,15 @@ Public Class FamilyNOAReport_Bulk
                                 noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST112
                             Else
                                 noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST112
+                            End If
+                        End If
+                        ' VALSATRO, as its single print: the TALREVAN procedures and layouts, but its own ST112.
+                        If chkInitialApproval.Checked AndAlso noaFormatDALLAFEN = Enumerations.FamilyNOAReport_DALLAFEN_Format.VALSATRO Then
+                            fieldFormatProcedureName = "srptFamilyNOA_VALSATRO_ST112"
+                            If spanish Then
+                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST112
+                            Else
+                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATRO_ST112
                             End If
                         End If
                         If chkTerminated.Checked Then
@@ -367,89 +376,6 @@ Public Class FamilyNOAReport_Bulk
                             Else
                                 fieldFormatProcedureName = "srptFamilyNOA_ST116"
                                 noaReport = New FamilyNOAReport_DALLAFEN_Default_ST116
-                            End If
-                        End If
-                    Case Enumerations.FamilyNOAReport_DALLAFEN_Format.VALSATRO
-                        ' As the single print: the TALREVAN procedures and layouts, but its own ST112.
-                        If chkChange.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST114"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST114
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST114
-                            End If
-                        End If
-                        If chkDenied.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST111"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST111
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST111
-                            End If
-                        End If
-                        If chkInitialApproval.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_VALSATRO_ST112"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST112
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_VALSATRO_ST112
-                            End If
-                        End If
-                        If chkTerminated.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST113"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST113
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST113
-                            End If
-                        End If
-                        If chkReqRcpt.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110
-                            End If
-                        End If
-                        If chkReqChange.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110B"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110B
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
-                            End If
-                        End If
-                        If chkChecklist.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST110A"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST110A
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110A
-                            End If
-                        End If
-                        If chkPaymentChange.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST115"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST115
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST115
-                            End If
-                        End If
-                        If chkReferral.Checked Then
-                            fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST109"
-                            If spanish Then
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST109
-                            Else
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST109
-                            End If
-                        End If
-                        If chkIneligibility.Checked Then
-                            If spanish Then
-                                fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST116_Spanish"
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST116
-                            Else
-                                fieldFormatProcedureName = "srptFamilyNOA_TALREVAN_ST116"
-                                noaReport = New FamilyNOAReport_DALLAFEN_TALREVAN_ST116
                             End If
                         End If
                 End Select
