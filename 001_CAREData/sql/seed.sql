@@ -602,6 +602,7 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('ProjectionFormat', '1'), ('ProviderPaymentRequestFormat', '1'), ('ProviderPaymentRequestProviderAddress', '1'),
         ('TimeSheetReportFormat', '11'), ('HourlyChildCountFormat', '0'), ('SignInSheetFormat', '0'), ('MELRATIA9600FamilyAddress', '1'),
         ('TimeSheetFamilyAddress', '1'), ('TimeSheetProviderAddress', '1'), ('TimeSheetEntryFormDefaultControl', 'txtTimeSheetID'),
+        ('ChildSearchFormDefaultControl', '1'), ('FamilySearchFormDefaultControl', '1'), ('ProviderSearchFormDefaultControl', '1'),
         ('AllowCertStartGreaterThanFamilyTerm', '0'), ('AllowDupFamilyEmail', '0'), ('AllowFamilyTermGreaterThanCertStop', '0'),
         ('AllowNeedScheduleForAllNeeds', '0'), ('AutofillTimeSheetControlNumber', '0'), ('CopyScheduleMemoTextToHoursTextForNewFamilyNOA', '0'),
         ('DaysPastNOAAppealDate', '0'), ('DaysPastNOAEffectiveDate', '0'), ('DefaultIncomeNOAEffectiveDate', '0'),

@@ -324,6 +324,24 @@ Public Class UtilitiesScreenTests
         End Try
     End Sub
 
+    ''' <summary>J352: the Misc. Format options save as the page shows them, and its attendance entry default 2 is stored as
+    ''' txtChildID, which the attendance entry's default cursor then takes.</summary>
+    <Fact>
+    Public Sub J352_MiscFormatOptionsSaveAsShownAndSetTheAttendanceEntryDefault()
+        Dim shown As New List(Of String) From {"OptionCategory", "MiscFormat"}
+        For Each field As Match In Regex.Matches(Site.GetPage("/Utilities/SystemOption/OptionData?optionCategory=MiscFormat"), "name=""(\w+)"" type=""text"" value=""([^""]*)""")
+            shown.AddRange({field.Groups(1).Value, field.Groups(2).Value})
+        Next
+        Try
+            Assert.Contains("The option was successfully updated!", Site.Post("/Utilities/SystemOption/UpdateOptions", shown.ToArray()))
+            Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "MiscFormat", "TimeSheetEntryFormDefaultControl", "2")
+            Assert.Equal("txtChildID", Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetEntryFormDefaultControl'"))
+            Assert.Equal("{""defaultPos"":2}", Site.GetPage("/ProviderPayment/ProviderPaymentEntry/DefaultCursorOption"))
+        Finally
+            Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "MiscFormat", "TimeSheetEntryFormDefaultControl", "1")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ACustomPropertyIsAddedToAControl()
         Dim controlName = "Control" & TestData.UniqueText()
