@@ -206,6 +206,14 @@ Public Class ReportsATests
                   "Payment plan " & Fam & ": payment 2 of 2")
     End Sub
 
+    ''' <summary>The aging's Language choice goes by the family's document language, as the bulk notices made from it print.</summary>
+    <Fact>
+    Public Sub J100_AgingLanguageIsTheDocumentLanguage()
+        Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = (SELECT ""NativeLanguageID"" FROM ""tlkpNativeLanguage"" WHERE ""NativeLanguage"" = 'Spanish' LIMIT 1) WHERE ""FamilyID"" = " & Fam)
+        AssertPdf(Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026", "Language", "1"), "Fam" & T & ", Pat")
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026", "Language", "0"))
+    End Sub
+
     ''' <summary>Loads a second world of ReportsAData.sql (tag T &amp; "b"); its family's ID.</summary>
     Private Function SecondFamily() As Integer
         Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", T & "b"))

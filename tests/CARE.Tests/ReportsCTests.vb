@@ -304,6 +304,14 @@ Public Class ReportsCTests
                   Fam & " - Fam" & T & ", Pat", Kid & " - Kid" & T & ", Kim", "Provider " & T)
         Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"FamilyTerminationStatus", "1"}).ToArray()))
     End Sub
+    ''' <summary>The Language choice goes by the family's document language, as its notice prints: a Spanish family is listed, marked Spanish, for Spanish only.</summary>
+    <Fact>
+    Public Sub J163_RecertificationLanguageIsTheDocumentLanguage()
+        Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = (SELECT ""NativeLanguageID"" FROM ""tlkpNativeLanguage"" WHERE ""NativeLanguage"" = 'Spanish' LIMIT 1) WHERE ""FamilyID"" = " & Fam)
+        Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "StartDate", "12/01/2026", "StopDate", "12/31/2026", "SortBy", "1", "FamilyTerminationStatus", "0", "ChildTerminationStatus", "0"}
+        AssertPdf(Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"Language", "1"}).ToArray()), Fam & " - Fam" & T & ", Pat", "[X] Spanish")
+        Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"Language", "0"}).ToArray()))
+    End Sub
     <Fact>
     Public Sub J159_FamilyIntake()
         Dim type = Sql("SELECT ""IntakeTransactionTypeID"" FROM ""tlkpIntakeTransactionType"" WHERE ""IntakeTransactionType"" = 'Intake " & T & "'")

@@ -454,7 +454,8 @@ LANGUAGE sql STABLE AS $$
       AND (coalesce("criProgramGroupID", 0) = 0 OR pg."ProgramGroupID" = "criProgramGroupID")
       AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
       AND ("criFamilyTermFrom" IS NULL OR f."TermDate" >= "criFamilyTermFrom") AND ("criFamilyTermTo" IS NULL OR f."TermDate" <= "criFamilyTermTo")
-      AND (coalesce("criLanguage", 2) = 2 OR f."Spanish" = ("criLanguage" = 1))
+      AND (coalesce("criLanguage", 2) = 2 OR coalesce((SELECT lower(lg."NativeLanguage") = 'spanish' FROM "tlkpNativeLanguage" lg
+           WHERE lg."NativeLanguageID" = f."DocumentLanguageID"), false) = ("criLanguage" = 1))
     ORDER BY 2, 1, f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", inv.idate
 $$;
 

@@ -518,17 +518,18 @@ RETURNS TABLE ("FamilyID" integer, "FamilyName" text, "CaseNumber" text, "Primar
                "Cri_SortBy" text, "Cri_RequiredActiveSchedule" text, "Forms" text, "frptFamilyRecertification" text, "chkShowChildren" boolean)
 LANGUAGE sql STABLE AS $$
     WITH fam AS (
-        SELECT f.* FROM "tblFamily" f
+        SELECT f.*, coalesce(lower(lg."NativeLanguage") = 'spanish', false) docspanish FROM "tblFamily" f
+        LEFT JOIN "tlkpNativeLanguage" lg ON lg."NativeLanguageID" = f."DocumentLanguageID"
         WHERE f."CertStopDate"::date BETWEEN coalesce("criStartDate", '-infinity')::date AND coalesce("criStopDate", 'infinity')::date
           AND (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID")
           AND (coalesce("criSpecialistID", 0) = 0 OR EXISTS (SELECT 1 FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = f."FamilyID" AND fs."SpecialistID" = "criSpecialistID"))
           AND (coalesce("criFamilyTerm", 0) NOT IN (1, 2) OR (f."TermDate" IS NOT NULL) = ("criFamilyTerm" = 1))
-          AND (coalesce("criLanguage", 2) NOT IN (0, 1) OR coalesce(f."Spanish", false) = ("criLanguage" = 1))
+          AND (coalesce("criLanguage", 2) NOT IN (0, 1) OR coalesce(lower(lg."NativeLanguage") = 'spanish', false) = ("criLanguage" = 1))
           AND (NOT coalesce("criRequireActiveSchedule", false) OR EXISTS (SELECT 1 FROM "tblChild" c JOIN "tblSchedule" s ON s."ChildID" = c."ChildID"
                WHERE c."FamilyID" = f."FamilyID" AND s."StartDate" <= f."CertStopDate" AND coalesce(s."StopDate", 'infinity') >= f."CertStopDate")))
     SELECT f."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", f."CaseNumber", f."PrimaryHomePhone", f."Address1", f."City",
            f."State", f."ZipCode", f."MailAddress1", f."MailCity", f."MailState", f."MailZipCode", f."CertStartDate", f."CertStopDate",
-           CASE WHEN f."TermDate" IS NULL THEN 'Active' ELSE 'Terminated' END, CASE WHEN f."Spanish" THEN 'Yes' ELSE 'No' END, f."TermDate",
+           CASE WHEN f."TermDate" IS NULL THEN 'Active' ELSE 'Terminated' END, CASE WHEN f.docspanish THEN 'Yes' ELSE 'No' END, f."TermDate",
            (SELECT sp."FirstName" || ' ' || sp."LastName" FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = fs."SpecialistID"
             WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
            c."ChildID", c."LastName" || ', ' || c."FirstName", c."TermDate", s."ScheduleID", s."StartDate", s."StopDate", pr."ProviderName",
