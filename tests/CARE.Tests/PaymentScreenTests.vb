@@ -451,6 +451,15 @@ Public Class PaymentScreenTests
         Assert.Equal(50D, CDec(PaymentCase.Scalar($"SELECT ""FullTimeRate"" FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = {c.Schedule}")))
     End Sub
 
+    ''' <summary>Issue 90 case 2 (J088): the several children's payment lines (ShowDetail_Multiple, which sets no HasEditRights) offer Edit.</summary>
+    <Fact>
+    Public Sub SeveralChildrensPaymentLinesOfferEdit()
+        Dim c = PaymentCase.Create()
+        Dim list = {"DivisionID", "1", "Startdate", "10/1/2026", "Stopdate", "10/31/2026", "ChildID", c.Child, "ProviderID", c.Provider, "IncludeAttendance", "0"}
+        Assert.Contains("""result"":true", Site.Post(Area & "ProviderPaymentEntry/CalculatePayment_Multiple", list.Concat({"PaymentSource", "1"}).ToArray()))
+        Assert.Contains("action=""/ProviderPayment/ProviderPaymentEntry/EditDetail""", Site.GetPage(Area & "ProviderPaymentEntry/ShowDetail_Multiple?" & SiteFixture.Form(list)))
+    End Sub
+
     ''' <summary>A form's fields that carry a value, as the browser posts them.</summary>
     Private Shared Function FormFields(form As String) As String
         Return String.Join("&", Text.RegularExpressions.Regex.Matches(form, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Text.RegularExpressions.Match).

@@ -234,6 +234,18 @@ Public Class SetupScreenTests
         Assert.Contains("The hours overlap another care time.", Site.GetPage("/Setup/CareTime"))
     End Sub
 
+    ''' <summary>Issue 90 case 5 (J255): a care time saved from its edit form is not compared with itself (Update leaves out form("CareTimeID")).</summary>
+    <Fact>
+    Public Sub ACareTimeSavedUnchangedFromItsEditFormIsNotFlagged()
+        Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
+        ' Hours above those of the care times that other tests left.
+        Dim above = CInt(AttendanceFeeData.Scalar("SELECT ceil(coalesce(max(""HoursStop""), 0)) + 1 FROM ""tlkpCareTime"""))
+        Dim created = Site.Post("/Setup/CareTime/Create?parentId=0", "Code", tag, "Name", tag, "HoursStart", above.ToString(), "HoursStop", (above + 1).ToString())
+        Dim edit = Site.GetPage(Regex.Match(created, "/Setup/CareTime/Edit/\d+").Value)
+        Site.Post(FormAction(edit), Filled(edit, tag, tag))
+        Assert.DoesNotContain("The hours overlap another care time.", Site.GetPage("/Setup/CareTime"))
+    End Sub
+
     ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
     ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays).</summary>
     <Fact>

@@ -10,7 +10,7 @@
         <td><%= item.ProgramID %></td><td><%= item.ScheduleID %></td><td><%= CDate(item.StartDate).ToShortDateString() %></td><td><%= CDate(item.StopDate).ToShortDateString() %></td>
         <td><%= item.PaymentTypeID %></td><td><%= item.RateTypeID %></td><td><%= item.CareTimeID %></td>
         <td class="rate"><%= String.Format("{0:N2}", item.Rate) %></td><td class="units"><%= item.Units %></td><td class="total"><%= String.Format("{0:N2}", item.Total) %></td>
-        <td><%= If(TypeOf item Is CAREData.ProviderPaymentEntry AndAlso item.RMRCapped, "Yes", "No") %></td><td><%= Html.Encode(If(TypeOf item Is CAREData.ProviderPaymentEntry, item.Notes, item.PayWho)) %><% If CInt(If(ViewData("HasEditRights"), 0)) = 1 Then %> <form data-call method="get" action="<%= Url.Action("EditDetail") %>"><input type="hidden" name="id" value="<%= item.ID %>" /><input type="submit" value="Edit" /></form><% End If %></td>
+        <td><%= If(TypeOf item Is CAREData.ProviderPaymentEntry AndAlso item.RMRCapped, "Yes", "No") %></td><td><%= Html.Encode(If(TypeOf item Is CAREData.ProviderPaymentEntry, item.Notes, item.PayWho)) %><% If CInt(If(ViewData("HasEditRights"), 1)) = 1 Then %> <form data-call method="get" action="<%= Url.Action("EditDetail") %>"><input type="hidden" name="id" value="<%= item.ID %>" /><input type="submit" value="Edit" /></form><% End If %></td>
     </tr>
     <% Next %>
 </table>
