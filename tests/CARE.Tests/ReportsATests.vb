@@ -288,6 +288,14 @@ Public Class ReportsATests
         AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString()), "Kid" & T & ", Kim", "Received " & T)
     End Sub
 
+    ''' <summary>Issue 90: the provider's payment technician is a specialist (the criteria's list): the status prints the specialist's name.</summary>
+    <Fact>
+    Public Sub J109_TheStatusPrintsThePaymentTechniciansName()
+        Dim spec = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'").ToString()
+        Sql("UPDATE ""tblProvider"" SET ""PaymentTechnician"" = " & spec & " WHERE ""ProviderID"" = " & Prov)
+        AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "PaymentTechnicianIDList", spec), "Sam Spec" & T)
+    End Sub
+
     <Fact>
     Public Sub J108_AttendanceSheetsAndCounts()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
@@ -360,6 +368,18 @@ Public Class ReportsATests
     <Fact>
     Public Sub J108_TheLogoLayoutPrintsOnTheSeedsAgency()
         AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
+    End Sub
+
+    ''' <summary>Issue 90: NORRARA and ZalveVex print after the Agency screen's "Remove logo" (the agency's image row kept without its image).</summary>
+    <Fact>
+    Public Sub J108_TheLogoLayoutsPrintAfterTheLogoIsRemoved()
+        CallForm(Site, Page("/Setup/Agency/Edit/1"), "DeleteLogo?FileName=Filepath")
+        Try
+            AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
+            AssertPdf(MarchSheets("54"), "Kim Kid" & T)
+        Finally
+            Sql("UPDATE ""tblAgencyImage"" SET ""Image"" = '\x00', ""ImageType"" = 'application/octet-stream' WHERE ""AgencyID"" = 1")
+        End Try
     End Sub
 
     ''' <summary>Issue 81: ZENLELIX prints the sheet of a schedule without a stop date, without the line that the referral ends.</summary>

@@ -761,7 +761,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblSchedule" sc ON sc."ScheduleID" = t."ScheduleID" LEFT JOIN "tlkpUser" u ON u."UserID" = t."UserID"
     JOIN "tlnkTimeSheetTimeSheetStatus" ts ON ts."TimeSheetID" = t."TimeSheetID"
     JOIN "tlkpTimeSheetStatus" s ON s."TimeSheetStatusID" = ts."TimeSheetStatusID"
-    LEFT JOIN "tlkpUser" su ON su."UserID" = ts."EntryUserID" LEFT JOIN "tlkpUser" pu ON pu."UserID" = p."PaymentTechnician"
+    LEFT JOIN "tlkpUser" su ON su."UserID" = ts."EntryUserID" LEFT JOIN "tlkpSpecialist" pu ON pu."SpecialistID" = p."PaymentTechnician"
     WHERE (coalesce("criDivisionID", 0) = 0 OR f."DivisionID" = "criDivisionID") AND (coalesce("criFamilyID", 0) = 0 OR f."FamilyID" = "criFamilyID")
       AND (coalesce("criChildID", 0) = 0 OR c."ChildID" = "criChildID") AND (coalesce("criProgramID", 0) = 0 OR t."ProgramID" = "criProgramID")
       AND (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID") AND (coalesce("criProviderAPID", '') = '' OR p."ProviderAPID" = "criProviderAPID")
@@ -1532,7 +1532,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpProgramGroup" g2 ON g2."ProgramGroupID" = pg."ProgramGroupID" LEFT JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL (SELECT t.* FROM "tlnkFamilySpecialist" fs JOIN "tlkpSpecialist" t USING ("SpecialistID")
                        WHERE fs."FamilyID" = f."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1) sp ON true
-    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID" LEFT JOIN "tlkpUser" u ON u."UserID" = p."PaymentTechnician"
+    LEFT JOIN "tblClassroom" cl ON cl."ClassroomID" = s."ClassroomID" LEFT JOIN "tlkpSpecialist" u ON u."SpecialistID" = p."PaymentTechnician"
     -- the schedule's hours on each day of the week (1 Sunday ... 7 Saturday), its weekly hours and whether any line is variable
     LEFT JOIN LATERAL (SELECT array_agg((SELECT coalesce(sum(sd."Hours"), 0) FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
                                          WHERE sd."ScheduleID" = s."ScheduleID" AND dd."DayID" = w) ORDER BY w) r,
@@ -1588,11 +1588,11 @@ RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT (t.r).* FROM 
     END LOOP;
 END $$;
 
--- What the agencies' sheets read beside their rows: every agency's logo, the first agency's logo, the sheets' standing
--- text, and a schedule's rates in the program (columns 5-10: regular rate type, full-time and part-time rate, then the
--- same for vacation care, which no schedule line keeps apart, so empty).
+-- What the agencies' sheets read beside their rows: every agency's logo (a deleted one empty, which the layouts print
+-- as none), the first agency's logo, the sheets' standing text, and a schedule's rates in the program (columns 5-10:
+-- regular rate type, full-time and part-time rate, then the same for vacation care, which no schedule line keeps apart, so empty).
 CREATE OR REPLACE FUNCTION "srptTimeSheet_AllAgencyLogo"() RETURNS TABLE ("AgencyID" integer, "Image" bytea) LANGUAGE sql STABLE AS $$
-    SELECT DISTINCT ON (i."AgencyID") i."AgencyID", i."Image" FROM "tblAgencyImage" i WHERE i."Image" IS NOT NULL ORDER BY i."AgencyID", i."AgencyImageID"
+    SELECT DISTINCT ON (i."AgencyID") i."AgencyID", coalesce(i."Image", '') FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID"
 $$;
 CREATE OR REPLACE FUNCTION "srptFamilyFeeStatement_AgencyLogo"() RETURNS TABLE ("Image" bytea) LANGUAGE sql STABLE AS $$
     SELECT "Image" FROM "srptTimeSheet_AllAgencyLogo"() LIMIT 1

@@ -1169,7 +1169,7 @@ LANGUAGE sql STABLE AS $$
                           AND date_trunc('month', a."StartDate") = date_trunc('month', l."StartDate")), 0)
                  / count(*) OVER (PARTITION BY l."ChildID", l."ProgramID", date_trunc('month', l."StartDate")), 4),
            CASE p."ProviderCategory" WHEN 1 THEN 'CenterBased' WHEN 2 THEN 'FamilyCare' ELSE 'Exempt' END,
-           (SELECT u."FirstName" || ' ' || u."LastName" FROM "tlkpUser" u WHERE u."UserID" = p."PaymentTechnician"),
+           (SELECT u."FirstName" || ' ' || u."LastName" FROM "tlkpSpecialist" u WHERE u."SpecialistID" = p."PaymentTechnician"),
            CASE WHEN l."DirectDepositExport" OR coalesce(p."DirectDeposit", false) THEN 'Direct Deposit' ELSE 'Check' END, fs."SpecialistID"
     FROM "tblAPLedger" l
     JOIN "tblProvider" p ON p."ProviderID" = l."ProviderID"

@@ -987,7 +987,7 @@ LANGUAGE sql STABLE AS $$
            pt."ProviderType", p."ProviderID", p."TaxID", p."ContractDate", p."Purge", p."HoldPayments", p."AgencyOwnedCenter", p."SpanishSpeaking",
            p."LicenseNoFCC", p."LicenseNoSchool", p."LicenseNoPreSchool", p."LicenseNoInfant", p."ProviderAPID", nl."NativeLanguage", p."Phone",
            p."PayeeName", p."Email", ac."Description", q."Description", p."DirectDeposit", sp."FirstName" || ' ' || sp."LastName", p."CellPhone",
-           (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpUser" WHERE "UserID" = "criPaymentTechnicianID"), tu."FirstName" || ' ' || tu."LastName",
+           (SELECT "FirstName" || ' ' || "LastName" FROM "tlkpSpecialist" WHERE "SpecialistID" = "criPaymentTechnicianID"), tu."FirstName" || ' ' || tu."LastName",
            p."ServiceStartDate", p."ServiceStopDate"
     FROM "tblProvider" p
     LEFT JOIN "tlkpProviderType" pt ON pt."ProviderTypeID" = p."ProviderTypeID"
@@ -995,7 +995,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tlkpAccreditation" ac ON ac."ID" = p."AccreditationStatusID"
     LEFT JOIN "tlkpQRISParticipation" q ON q."ID" = p."QRISParticipationID"
     LEFT JOIN "tlkpSpecialist" sp ON sp."SpecialistID" = p."ProviderSpecialistID"
-    LEFT JOIN "tlkpUser" tu ON tu."UserID" = p."PaymentTechnician"
+    LEFT JOIN "tlkpSpecialist" tu ON tu."SpecialistID" = p."PaymentTechnician"
     WHERE (coalesce("criProviderID", 0) = 0 OR p."ProviderID" = "criProviderID")
       AND ("criProviderNameStart" IS NULL OR p."ProviderName" >= "criProviderNameStart") AND ("criProviderNameStop" IS NULL OR p."ProviderName" <= "criProviderNameStop" || 'zzz')
       AND (coalesce("criProviderStatusID", '') = '' OR EXISTS (SELECT 1 FROM "tlnkProviderStatus" ps WHERE ps."ProviderID" = p."ProviderID"
