@@ -1,4 +1,4 @@
 <%@ Page Title="System options" Language="VB" MasterPageFile="~/Views/Shared/Site.Master" Inherits="System.Web.Mvc.ViewPage" %>
 <asp:Content ID="Main" ContentPlaceHolderID="MainContent" runat="server">
-    <% Html.RenderPartial("_Options", New String() {"IncomeCalculation", "MaxStateMedianFamilyIncomePercentage", "IncomeFeeEffectiveDateDays", "MonthsAfterCashAidTermDate"}) %>
+    <% Html.RenderPartial("_Options", New String() {"IncomeCalculation", "MaxStateMedianFamilyIncomePercentage", "IncomeFeeEffectiveDateDays", "MonthsAfterCashAidTermDate", "DefaultIncomeNOAEffectiveDate", "DefaultInitialAndRecertOptInIncomeToBlank", "FamilyIncomeExceedsMaxPercentNotification", "FamilyIncomeExceedsMaxPercentNotificationRecert", "GenerateChangeIncomeNOA", "GenerateInitialIncomeAssessmentNOA", "IncomeCalculationAnnually", "IncomeCalculationBimonthly", "IncomeCalculationBiweekly", "IncomeCalculationDaily", "IncomeCalculationHourly", "IncomeCalculationMonthly", "IncomeCalculationSemiMonthly", "IncomeCalculationWeekly", "IncomeEffectiveDateCurrentDate", "NotifyIncomeCheckUponNewChild", "SetWaiveFeeForIncomeEntryBasedOnIncomeSource"}) %>
 </asp:Content>
