@@ -74,6 +74,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
+    Public Sub J207_The9600PrintsTheEmployersNotesWhenShowEmploymentNotesIsOn()
+        Sql("UPDATE ""tblFamilyEmployment"" SET ""Notes"" = 'Night shift " & T & "' WHERE ""FamilyID"" = " & Fam)
+        Const criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
+        ChildProviderData.WithOption("ShowEmploymentNotes", "0", Sub() Assert.DoesNotContain("(Night shift " & T & ")", Report("/Reports/MELRATIA9600Report/DisplayReport", criteria)))
+        ChildProviderData.WithOption("ShowEmploymentNotes", "1", Sub() AssertPdf(Report("/Reports/MELRATIA9600Report/DisplayReport", criteria), "Acme {T}|Night shift {T}"))
+    End Sub
+
+    <Fact>
     Public Sub J195_CheckDateRangeIsTheCriteriasCheckDates()
         ' Paid 5 April for March's service: the heading gives the dates asked for.
         AssertPdf(Report("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/05/2026&StopDate=04/06/2026&BatchNumberFrom=2&BatchNumberTo=2"),

@@ -1451,12 +1451,12 @@ $$;
 
 CREATE OR REPLACE FUNCTION "srptNineDataElements_EmploymentSchool"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
     "criParentTypeID" integer DEFAULT 1, "criExcludefrom9600" boolean DEFAULT false)
-RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
-    SELECT e."CompanyName", concat_ws(' ', e."Address1", e."Address2"), e."City", e."State", e."ZipCode" FROM "tblFamilyEmployment" e
+RETURNS TABLE ("Name" text, "Address" text, "City" text, "State" text, "ZipCode" text, "Notes" text) LANGUAGE sql STABLE AS $$
+    SELECT e."CompanyName", concat_ws(' ', e."Address1", e."Address2"), e."City", e."State", e."ZipCode", e."Notes" FROM "tblFamilyEmployment" e
     WHERE e."FamilyID" = "criFamilyID" AND (e."ParentTypeID" = 1) = ("criParentTypeID" = 1)
       AND coalesce(e."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(e."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
     UNION ALL
-    SELECT s."SchoolName", concat_ws(' ', s."Address1", s."Address2"), s."City", s."State", s."ZipCode" FROM "tblFamilySchool" s
+    SELECT s."SchoolName", concat_ws(' ', s."Address1", s."Address2"), s."City", s."State", s."ZipCode", s."Notes" FROM "tblFamilySchool" s
     WHERE s."FamilyID" = "criFamilyID" AND (s."ParentTypeID" = 1) = ("criParentTypeID" = 1)
       AND coalesce(s."StartDate", '-infinity') <= coalesce("criEffectiveDate", now()) AND coalesce(s."StopDate", 'infinity') >= coalesce("criEffectiveDate", now())
 $$;
@@ -1664,7 +1664,7 @@ CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchool"("criFamilyID" dou
     "criApplicationType" double precision DEFAULT 1, "criPrintAddress" double precision DEFAULT 1, "criSectionVIIEligibilityStatus" double precision DEFAULT 0,
     "criPrintBlank" boolean DEFAULT false, "cri9600ReportID" double precision DEFAULT 0, "criParentTypeID" integer DEFAULT 1)
 RETURNS TABLE ("Name" text, "Notes" text, "Address" text, "City" text, "ZipCode" text) LANGUAGE sql STABLE AS $$
-    SELECT x."Name", NULL::text, x."Address", x."City", x."ZipCode" FROM "srptNineDataElements_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
+    SELECT x."Name", x."Notes", x."Address", x."City", x."ZipCode" FROM "srptNineDataElements_EmploymentSchool"("criFamilyID", "criEffectiveDate", "criParentTypeID") x
 $$;
 
 CREATE OR REPLACE FUNCTION "srptMELRATIA9600_EmploymentSchoolHours"("criFamilyID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
