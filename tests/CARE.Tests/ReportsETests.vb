@@ -526,6 +526,15 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
+    Public Sub RateExceedsRMROnTheFamilyCertificateNotesTheRateAboveTheMarketRate()
+        ' The line's rate 50 is above the market rate 11.22: with RateExceedsRMR on, the certificate's notes say so.
+        Const certificate = "/Reports/CertificateReport/PrintFamilyCertificate", criteria = "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&ReportFormat=1"
+        Const memo = "(Rates are at or over the Market Rate Maximum.)"
+        ChildProviderData.WithOption("RateExceedsRMR", "0", Sub() Assert.DoesNotContain(memo, Report(certificate, criteria)))
+        ChildProviderData.WithOption("RateExceedsRMR", "1", Sub() Assert.Contains(memo, Report(certificate, criteria)))
+    End Sub
+
+    <Fact>
     Public Sub StatusNotesTakeTheRedFlagChoice()
         ' The family's status is red-flagged, the child's is not: 0 leaves red flags out, 1 keeps only them.
         Dim family = "SELECT count(*) FROM ""srptFamilyStatus""(NULL, {0}, '2026-02-01', '2026-02-28', 0, NULL, false, " & Fam & ")"
