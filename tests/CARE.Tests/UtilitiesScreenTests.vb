@@ -347,15 +347,12 @@ Public Class UtilitiesScreenTests
     <Fact>
     Public Sub J352_The801AIncomeCeilingSetOnItsPagePrintsInTheCDD801A()
         Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", "R" & TestData.UniqueText().Substring(0, 7)))
-        Dim shown As New List(Of String) From {"OptionCategory", "StateReportFormat"}
-        Dim ceiling = ""
-        For Each field As Match In Regex.Matches(Site.GetPage("/Utilities/SystemOption/OptionData?optionCategory=StateReportFormat"), "name=""(\w+)"" type=""text"" value=""([^""]*)""")
-            If field.Groups(1).Value = "801ASMI" Then ceiling = field.Groups(2).Value
-            shown.AddRange({field.Groups(1).Value, If(field.Groups(1).Value = "801ASMI", "80", field.Groups(2).Value)})
-        Next
-        Assert.Equal("85", ceiling)
+        Dim shown = AttendanceFeeScreenTests.FormFields(Site.GetPage("/Utilities/SystemOption/OptionData?optionCategory=StateReportFormat"))
+        Dim ceiling = Array.IndexOf(shown, "801ASMI") + 1
+        Assert.Equal("85", shown(ceiling))
+        shown(ceiling) = "80"
         Try
-            Assert.Contains("The option was successfully updated!", Site.Post("/Utilities/SystemOption/UpdateOptions", shown.ToArray()))
+            Assert.Contains("The option was successfully updated!", Site.Post("/Utilities/SystemOption/UpdateOptions", shown))
             Site.GetPage("/Reports/CDD801AReport")
             Dim report = Site.FetchBytes(Site.Cookies, "/Reports/CDD801AReport/DisplayReport", "DivisionID=1&ProgramGroupID=0&Month=2&Year=2026&DataSource=1&ExcludePrivateFamilies=false")
             Assert.Contains("(Inc > 80%) Tj", Encoding.UTF8.GetString(report))
