@@ -1422,13 +1422,18 @@ LANGUAGE sql STABLE AS $$
            AND (coalesce(tsstop, 0) = 0 OR t."TimeSheetID" <= tsstop)))
 $$;
 
--- The columns of an attendance sheet's day (srptTimeSheet_Default and the agencies' sheets built on it).
+-- The columns of an attendance sheet's day (srptTimeSheet_Default and the agencies' sheets built on it), made again
+-- when a database of the earlier columns (the weekdays and memo as flags) loads these functions.
 DO $$ BEGIN
+    IF (SELECT format_type(a.atttypid, NULL) FROM pg_attribute a WHERE a.attrelid = (SELECT typrelid FROM pg_type WHERE oid = to_regtype('"rptaTimeSheetDay"'))
+        AND a.attname = 'RegSun') = 'boolean' THEN
+        DROP TYPE "rptaTimeSheetDay" CASCADE;
+    END IF;
     IF to_regtype('"rptaTimeSheetDay"') IS NULL THEN
         CREATE TYPE "rptaTimeSheetDay" AS ("TimeSheetID" integer, "Barcode" text, "ScheduleID" integer, "Schedule" text, "ScheduleMonth" integer, "MonthName" text,
-               "CalendarDate" timestamp, "HasService" boolean, "RegSun" boolean, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean,
-               "RegThu" boolean, "RegFri" boolean, "RegSat" boolean, "VacSun" boolean, "VacMon" boolean, "VacTue" boolean, "VacWed" boolean,
-               "VacThu" boolean, "VacFri" boolean, "VacSat" boolean, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
+               "CalendarDate" timestamp, "HasService" boolean, "RegSun" text, "RegMon" text, "RegTue" text, "RegWed" text,
+               "RegThu" text, "RegFri" text, "RegSat" text, "VacSun" text, "VacMon" text, "VacTue" text, "VacWed" text,
+               "VacThu" text, "VacFri" text, "VacSat" text, "ChildID" integer, "ChildFirstName" text, "ChildLastName" text,
                "ChildAge" integer, "FamilyID" integer, "SortByLastName" text, "SortByFirstName" text, "ProgramCode" text, "ProviderID" integer,
                "ProviderName" text, "ProviderAPID" text, "ProviderType" text, "ProviderPhone" text, "ProviderAddress1" text, "ProviderAddress2" text,
                "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text, "AgencyName" text, "AgencyAddress" text, "AgencyPhone" text,
@@ -1438,7 +1443,7 @@ DO $$ BEGIN
                "SpanishSpeaking" boolean, "AccountantFirstName" text, "AccountantLastName" text, "AgencyID" integer, "AgencyAddress2" text,
                "AgencyEmail" text, "DayOfWeek" integer, "Month" text, "Year" text, "ScheduleYear" integer, "FullMonthName" text,
                "StartDate" timestamp, "StopDate" timestamp, "ScheduleStartDate" timestamp, "ScheduleStopDate" timestamp, "MaxWeeklyHours" numeric,
-               "PayActual" boolean, "PayEnrolled" boolean, "Memo" boolean, "ClassName" text, "ProgramID" integer, "ProgramName" text,
+               "PayActual" boolean, "PayEnrolled" boolean, "Memo" text, "ClassName" text, "ProgramID" integer, "ProgramName" text,
                "ProgramDisplay" text, "ProviderTypeCode" text, "BirthDate" timestamp, "FullTimeFee" numeric, "PartTimeFee" numeric,
     "Address1" text, "Address2" text, "City" text, "State" text, "ZipCode" text, "Phone" text, "CityStateZip" text,
     "AbsenceCharge" boolean, "PrimaryHomePhone" text, "FamilyAddress1" text, "FamilyAddress2" text, "FamilyCity" text, "FamilyState" text,
@@ -1463,8 +1468,20 @@ DO $$ BEGIN
     END IF;
 END $$;
 
+-- A schedule's care times on each day of the week (1 Sunday ... 7 Saturday) from its lines of one payment type (01 regular,
+-- 02 vacation): each line's times as "7:00 AM - 3:30 PM", or its daily hours when it has no times, one under the other.
+CREATE OR REPLACE FUNCTION "rptaScheduleDayTimes"(sched integer, code text) RETURNS text[] LANGUAGE sql STABLE AS $$
+    SELECT array_agg((SELECT string_agg(CASE WHEN coalesce(sd."StartTime", sd."StopTime") IS NULL THEN to_char(sd."Hours", 'FM990.00') || ' hrs'
+                                             ELSE concat_ws(' - ', to_char(sd."StartTime", 'FMHH12:MI AM'), to_char(sd."StopTime", 'FMHH12:MI AM')) END,
+                                        E'\n' ORDER BY sd."StartTime", sd."ScheduleDetailID")
+                      FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
+                      JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = sd."PaymentTypeID"
+                      WHERE sd."ScheduleID" = sched AND pt."PaymentTypeCode" = code AND dd."DayID" = w) ORDER BY w)
+    FROM generate_series(1, 7) w
+$$;
+
 -- The default attendance sheet: each day of each sheet's month with whether the schedule covers it, the schedule's
--- regular and vacation days (1 Sunday ... 7 Saturday), and the child, family (with its fee of the month), specialist,
+-- regular and vacation care times on each weekday (1 Sunday ... 7 Saturday), its memo, and the child, family (with its fee of the month), specialist,
 -- provider (with its payment technician) and agency.
 CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criPremium" integer DEFAULT 2, "criVariable" integer DEFAULT 2, "criLimitByCertDates" boolean DEFAULT false,
@@ -1480,19 +1497,14 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_Default"("criDivisionID" integer DEFAU
     "criProgramGroupID" integer DEFAULT 0)
 RETURNS SETOF "rptaTimeSheetDay"
 LANGUAGE sql STABLE AS $$
-    WITH t AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
+    WITH d AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
                    "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
                    "criProviderStop", "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop",
-                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter")),
-         d AS (SELECT t.*, (SELECT array_agg(dd."DayID") FROM "tblScheduleDetail" sd JOIN "tlnkScheduleDetailDay" dd USING ("ScheduleDetailID")
-                            WHERE sd."ScheduleID" = t."ScheduleID") days
-               FROM t)
+                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter"))
     SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
            'Schedule ' || d."ScheduleID", extract(month FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
            NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
-           1 = ANY (coalesce(d.days, '{}')), 2 = ANY (coalesce(d.days, '{}')), 3 = ANY (coalesce(d.days, '{}')), 4 = ANY (coalesce(d.days, '{}')),
-           5 = ANY (coalesce(d.days, '{}')), 6 = ANY (coalesce(d.days, '{}')), 7 = ANY (coalesce(d.days, '{}')),
-           false, false, false, false, false, false, false,
+           reg.t[1], reg.t[2], reg.t[3], reg.t[4], reg.t[5], reg.t[6], reg.t[7], vac.t[1], vac.t[2], vac.t[3], vac.t[4], vac.t[5], vac.t[6], vac.t[7],
            c."ChildID", c."FirstName", c."LastName", extract(year FROM age(d."MonthStart", c."BirthDate"))::int, f."FamilyID",
            CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", pg."ProgramCode", p."ProviderID",
            p."ProviderName", p."ProviderAPID", pt."ProviderType", p."Phone",
@@ -1506,7 +1518,7 @@ LANGUAGE sql STABLE AS $$
            f."PrimaryHomePhone", f."CaseNumber", f."Spanish", u."FirstName", u."LastName", a."AgencyID", a."Address2", a."EmailAddress",
            extract(dow FROM g)::int + 1, to_char(d."MonthStart", 'FMMonth'), to_char(d."MonthStart", 'YYYY'),
            extract(year FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth'), d."MonthStart"::timestamp, d."MonthStop"::timestamp,
-           s."StartDate", s."StopDate", s."WeeklyHoursRegular", s."PayActual", s."PayEnrolled", coalesce(s."Memo", '') <> '', cl."ClassName", pg."ProgramID",
+           s."StartDate", s."StopDate", s."WeeklyHoursRegular", s."PayActual", s."PayEnrolled", s."Memo", cl."ClassName", pg."ProgramID",
            pg."ProgramName", coalesce(pg."DisplayCode", pg."ProgramCode"), pt."ProviderTypeCode", c."BirthDate", fee."FullTimeFee"::numeric, fee."PartTimeFee"::numeric,
            p."Address1", p."Address2", p."City", p."State", p."ZipCode", p."Phone", p."City" || ', ' || p."State" || ' ' || p."ZipCode",
            p."AbsenceCharge", f."PrimaryHomePhone",
@@ -1541,6 +1553,7 @@ LANGUAGE sql STABLE AS $$
                               s."WeeklyHoursRegular" weekly
                        FROM generate_series(1, 7) w) h ON true
     LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."FamilyFeeEffectiveDate" <= d."MonthStop" LIMIT 1) fee ON true
+    CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"(s."ScheduleID", '01') t) reg CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"(s."ScheduleID", '02') t) vac
     -- the sheet's month laid out by day of the month (empty past its end) with whether the schedule covers each day
     CROSS JOIN LATERAL (SELECT array_agg(CASE WHEN x <= d."MonthStop" THEN x::timestamp END ORDER BY x) cal,
                                array_agg(CASE WHEN x <= d."MonthStop" THEN (NOT coalesce("criBlank", false) AND x BETWEEN s."StartDate"::date
@@ -1574,7 +1587,11 @@ DO $$ DECLARE n text; BEGIN
     "criCountByProvider" integer DEFAULT 0, "criBasedFamilySpecialist" boolean DEFAULT false, "criAgencyID" integer DEFAULT 1, "criPaperless" integer DEFAULT 2,
     "criProgramGroupID" integer DEFAULT 0,
     "criProviderSpecialistID" integer DEFAULT 0, "criPaymentTechnicianID" integer DEFAULT 0)
-RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT (t.r).* FROM (SELECT r, row_number() OVER () n FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") r) t WHERE %s ORDER BY %s t.n $f$', n, CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_Calendar', 'srptTimeSheet_SELVITOR')
+RETURNS SETOF "rptaTimeSheetDay" LANGUAGE sql STABLE AS $f$ SELECT %s FROM (SELECT r, row_number() OVER () n FROM "srptTimeSheet_Default"("criDivisionID", "criStartDate", "criStopDate", "criPremium", "criVariable", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criProviderID", "criProviderAPID", "criMultipleSites", "criReprint", "criProviderStart", "criProviderStop", "criClassroomID", "criProviderTypeID", "criAgencyOwnedCenter", "criFamilyID", "criFamilyStart", "criFamilyStop", "criChildID", "criChildStart", "criChildStop", "criScheduleID", "criProgramID", "criSpecialistID", "criUserID", "criSortBy", "criLogJob", "criBlank", "criProviderAddress", "criFamilyAddress", "criTimeSheetIDStart", "criTimeSheetIDStop", "criGenerateHistory", "criIncludePreviouslyPrintedTimesheets", "criCountByProvider", "criBasedFamilySpecialist", "criAgencyID", "criPaperless", "criProgramGroupID") r) t WHERE %s ORDER BY %s t.n $f$', n,
+            -- the TALREVAN signature sheets tick their memo box when the schedule has a memo (Memo 'true' or 'false')
+            CASE WHEN n = 'srptTimeSheet_TALREVAN' THEN '(jsonb_populate_record(t.r, jsonb_build_object(''Memo'', coalesce((t.r)."Memo", '''') <> ''''))).*'
+                 ELSE '(t.r).*' END,
+            CASE WHEN n IN ('srptTimeSheet_Lordavel', 'srptTimeSheet_ValneLix', 'srptTimeSheet_TALREVAN', 'srptTimeSheet_Calendar', 'srptTimeSheet_SELVITOR')
             THEN '(r)."CalendarDate" = date_trunc(''month'', (r)."CalendarDate")' ELSE 'true' END,
             -- each layout's groups, outermost first, then the default sheet's own order
             CASE WHEN n IN ('srptTimeSheet_Beanstalk', 'srptTimeSheet_PELRELIA', 'srptTimeSheet_WelvorixCollege', 'srptTimeSheet_SELVITOR', 'srptTimeSheet_TALREVAN')
@@ -1591,7 +1608,7 @@ END $$;
 
 -- What the agencies' sheets read beside their rows: every agency's logo (a deleted one empty, which the layouts print
 -- as none), the first agency's logo, the sheets' standing text, and a schedule's rates in the program (columns 5-10:
--- regular rate type, full-time and part-time rate, then the same for vacation care, which no schedule line keeps apart, so empty).
+-- regular rate type, full-time and part-time rate of a line that is not vacation care (payment type 02), then a vacation line's).
 CREATE OR REPLACE FUNCTION "srptTimeSheet_AllAgencyLogo"() RETURNS TABLE ("AgencyID" integer, "Image" bytea) LANGUAGE sql STABLE AS $$
     SELECT DISTINCT ON (i."AgencyID") i."AgencyID", coalesce(i."Image", '') FROM "tblAgencyImage" i ORDER BY i."AgencyID", i."AgencyImageID"
 $$;
@@ -1606,9 +1623,11 @@ CREATE OR REPLACE FUNCTION "srptTimeSheet_Calendar_SchedData"("criScheduleID" in
 RETURNS TABLE ("ScheduleID" integer, "ProgramID" integer, "ScheduleDetailID" integer, "Hours" numeric, "WeeklyHours" numeric,
                "RegRateType" text, "RegFTRate" numeric, "RegPTRate" numeric, "VacRateType" text, "VacFTRate" numeric, "VacPTRate" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT d."ScheduleID", d."ProgramID", d."ScheduleDetailID", d."Hours", d."WeeklyHours", r."RateType", d."FullTimeRate", d."PartTimeRate",
-           NULL::text, NULL::numeric, NULL::numeric
+    SELECT d."ScheduleID", d."ProgramID", d."ScheduleDetailID", d."Hours", d."WeeklyHours", CASE WHEN NOT v.vac THEN r."RateType" END,
+           CASE WHEN NOT v.vac THEN d."FullTimeRate" END, CASE WHEN NOT v.vac THEN d."PartTimeRate" END,
+           CASE WHEN v.vac THEN r."RateType" END, CASE WHEN v.vac THEN d."FullTimeRate" END, CASE WHEN v.vac THEN d."PartTimeRate" END
     FROM "tblScheduleDetail" d LEFT JOIN "tlkpRateType" r ON r."RateTypeID" = d."RateTypeID"
+    CROSS JOIN LATERAL (SELECT coalesce((SELECT pt."PaymentTypeCode" = '02' FROM "tlkpPaymentType" pt WHERE pt."PaymentTypeID" = d."PaymentTypeID"), false) vac) v
     WHERE d."ScheduleID" = "criScheduleID" AND (coalesce("criProgramID", 0) = 0 OR d."ProgramID" = "criProgramID")
     ORDER BY d."ScheduleDetailID"
 $$;

@@ -1120,7 +1120,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- J228: the sign-in sheet of the PRINOVIK layout: the standard lines with the agency, provider and family's addresses
--- and the weekdays the schedule's lines cover.
+-- and the regular care times of the schedule on each weekday.
 CREATE OR REPLACE FUNCTION "srptSignInSheet_PRINOVIK"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criSortBy" double precision DEFAULT 1, "criHideWeekendDays" boolean DEFAULT false)
@@ -1129,18 +1129,19 @@ RETURNS TABLE ("HasService" boolean, "Is3rdWed" boolean, "IsClosed" boolean, "Lo
                "AgencyAddress" text, "FamilyID" integer, "BestInterest" boolean, "AvailableBestInterest" boolean, "MonthName" text, "AgencyPhone" text,
                "ProviderPhone" text, "ParentName" text, "SpecialistFirstName" text, "SpecialistLastName" text, "AgencyCity" text, "AgencyState" text,
                "AgencyZipCode" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
-               "CalendarDate" timestamp, "RegMon" boolean, "RegTue" boolean, "RegWed" boolean, "RegThu" boolean, "RegFri" boolean, "RegSat" boolean,
-               "RegSun" boolean, "ChildName" text)
+               "CalendarDate" timestamp, "RegMon" text, "RegTue" text, "RegWed" text, "RegThu" text, "RegFri" text, "RegSat" text,
+               "RegSun" text, "ChildName" text)
 LANGUAGE sql STABLE AS $$
     SELECT x."HasService", extract(isodow FROM x.d) = 3 AND extract(day FROM x.d) BETWEEN 15 AND 21, false, (x.p)."ProviderName", x."ClassName", x."SortBy",
            (x.c)."ChildID", (x.p)."ProviderID", (x.s)."ClassroomID", extract(year FROM x.d)::int, extract(month FROM x.d)::int, (x.s)."ScheduleID",
            a."AgencyName", a."Address1", (x.f)."FamilyID", NULL::boolean, NULL::boolean, trim(to_char(x.d, 'Month')), a."Phone", (x.p)."Phone",
            (x.f)."PrimaryFirstName" || ' ' || (x.f)."PrimaryLastName", sp."FirstName", sp."LastName", a."City", a."State", a."ZipCode", (x.p)."Address1",
-           (x.p)."Address2", (x.p)."City", (x.p)."State", (x.p)."ZipCode", x.d, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean, NULL::boolean,
-           NULL::boolean, NULL::boolean, (x.c)."LastName" || ', ' || (x.c)."FirstName"
+           (x.p)."Address2", (x.p)."City", (x.p)."State", (x.p)."ZipCode", x.d, reg.t[2], reg.t[3], reg.t[4], reg.t[5], reg.t[6], reg.t[7], reg.t[1],
+           (x.c)."LastName" || ', ' || (x.c)."FirstName"
     FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL "rptbSpecialist"((x.f)."FamilyID") sp ON true
+    CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"((x.s)."ScheduleID", '01') t) reg
     ORDER BY 4, 5, 6, 7, 8, 9, 10, 11, 12, x.d
 $$;
 
