@@ -408,6 +408,26 @@ Public Class ReportsATests
         Assert.Equal(1, Regex.Matches(MarchSheets(format), "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)
     End Sub
 
+    ''' <summary>Issue 96: the standard sheet prints the care times of the schedule's regular (01) and vacation (02) lines under the weekdays
+    ''' they cover (the stand-in wraps "7:00 AM - 3:30 PM" in its cell), and SyneTor's the schedule's memo.</summary>
+    <Fact>
+    Public Sub J108_TheSheetsPrintTheRegularAndVacationTimesAndTheMemo()
+        Sql("WITH l AS (INSERT INTO ""tblScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""ProgramID"", ""Hours"", ""StartTime"", ""StopTime"", ""Variable"", ""Evening"", ""Weekend"", " &
+            """Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"") SELECT " & Sch & ", ""PaymentTypeID"", " & Prog & ", 8, a, b, false, false, false, false, false, false, false, false " &
+            "FROM ""tlkpPaymentType"" JOIN (VALUES ('01', timestamp '2026-01-01 07:00', timestamp '2026-01-01 15:30'), ('02', '2026-01-01 08:00', '2026-01-01 17:00')) v(c, a, b) " &
+            "ON ""PaymentTypeCode"" = c RETURNING ""ScheduleDetailID"") INSERT INTO ""tlnkScheduleDetailDay"" (""ScheduleDetailID"", ""DayID"") SELECT ""ScheduleDetailID"", g " &
+            "FROM l, generate_series(2, 6) g; UPDATE ""tblSchedule"" SET ""Memo"" = 'Bring lunch on Fridays' WHERE ""ScheduleID"" = " & Sch)
+        Try
+            Dim week = Function(times As String) String.Join(" ", Enumerable.Repeat(times, 5))
+            Dim sheet = Texts(MarchSheets("11"))
+            Assert.Contains("MON TUES WED THU FRI SAT SUN " & week("7:00 AM - 3:30") & " Regular Schedule " & week("PM") & " " & week("8:00 AM - 5:00") & " Vacation Schedule", sheet)
+            Assert.DoesNotContain("True", sheet)
+            Assert.Contains("MEMO Bring lunch on Fridays", Texts(MarchSheets("44")))
+        Finally
+            Sql("DELETE FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = " & Sch & " AND ""StartTime"" IS NOT NULL; UPDATE ""tblSchedule"" SET ""Memo"" = NULL WHERE ""ScheduleID"" = " & Sch)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub J108_TheCriteriaFillTheDueDateAndTheProgramGroupsFormat()
         Dim screen = Page("/Reports/AttendanceSheetReport")
