@@ -510,6 +510,15 @@ Namespace GrapeCity.ActiveReports
             Next
             s.OnFormat()
             If Not s.Visible OrElse R.Cancelled Then Return Nothing
+            ' A text box that can grow has grown to fit its text when BeforePrint reads it; each record starts from the design heights.
+            Dim design As New Dictionary(Of ARControl, Single)
+            For Each c As ARControl In s.Controls
+                design(c) = c.Height
+            Next
+            For Each tb In s.Controls.OfType(Of TextBox).Where(Function(t) t.CanGrow AndAlso Not String.IsNullOrEmpty(t.Text))
+                Dim size = ReportText.FontSize(tb.Style)
+                tb.Height = Math.Max(tb.Height, ReportText.Wrap(tb.Text, tb.Width, size).Count * size * 1.2F / 72)
+            Next
             s.OnBeforePrint()
 
             Dim band As New Band() With {.Height = s.Height}
@@ -522,14 +531,15 @@ Namespace GrapeCity.ActiveReports
                 If TypeOf c Is PageBreak Then band.Breaks.Add(c.Top)
                 Dim grow As Single = 0
                 Dim items = ControlItems(c, grow)
-                ' A control with a background colour paints it over the section's text drawn before it: a text all under it goes.
+                ' A control with a background colour paints it over the section's text drawn before it: a text all under it goes
+                ' (not that of a control above it, which its growth pushes it down from).
                 If Paints(c) Then
-                    For Each t In laid
+                    For Each t In laid.Where(Function(x) x.Item1.Top + design(x.Item1) > c.Top + 0.001F)
                         t.Item2.RemoveAll(Function(it) it.Kind = ItemKind.Text AndAlso Export.Pdf.Section.PdfExport.Edge(it, False) >= c.Left - 0.001F AndAlso
                             Export.Pdf.Section.PdfExport.Edge(it, True) <= c.Left + c.Width + 0.001F AndAlso it.Y >= c.Top - 0.001F AndAlso it.Y + it.H <= c.Top + c.Height + grow + 0.001F)
                     Next
                 End If
-                laid.Add(Tuple.Create(c, items, grow))
+                laid.Add(Tuple.Create(c, items, grow + Math.Max(0, c.Height - design(c))))
             Next
             ' A control that grows pushes down the controls below it.
             Dim shift As New Dictionary(Of ARControl, Single)
@@ -537,7 +547,7 @@ Namespace GrapeCity.ActiveReports
             For Each t In laid.OrderBy(Function(x) x.Item1.Top)
                 Dim c = t.Item1, dy As Single = 0
                 For Each u In laid
-                    If u.Item1 IsNot c AndAlso shift.ContainsKey(u.Item1) AndAlso u.Item1.Top + u.Item1.Height <= c.Top + 0.001F Then
+                    If u.Item1 IsNot c AndAlso shift.ContainsKey(u.Item1) AndAlso u.Item1.Top + design(u.Item1) <= c.Top + 0.001F Then
                         dy = Math.Max(dy, shift(u.Item1) + u.Item3)
                     End If
                 Next
@@ -545,7 +555,10 @@ Namespace GrapeCity.ActiveReports
                 For Each it In t.Item2
                     band.Items.Add(it.Moved(0, dy))
                 Next
-                bottom = Math.Max(bottom, c.Top + c.Height + dy + t.Item3)
+                bottom = Math.Max(bottom, c.Top + design(c) + dy + t.Item3)
+            Next
+            For Each c In design.Keys
+                c.Height = design(c)
             Next
             If Not clipped Then band.Height = Math.Max(band.Height, bottom)
             If s.CanShrink Then band.Height = Math.Min(band.Height, bottom)

@@ -1500,11 +1500,14 @@ LANGUAGE sql STABLE AS $$
     WITH d AS (SELECT * FROM "rptaTimeSheets"("criStartDate", "criStopDate", "criDivisionID", "criProviderID", "criProviderAPID", "criClassroomID",
                    "criProviderTypeID", "criFamilyID", "criChildID", "criScheduleID", "criProgramID", "criSpecialistID", "criProviderStart",
                    "criProviderStop", "criFamilyStart", "criFamilyStop", "criChildStart", "criChildStop", "criTimeSheetIDStart", "criTimeSheetIDStop",
-                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter"))
+                   "criProgramGroupID", "criLimitByCertDates", "criLimitByChildTermDate", "criLimitByFamilyTermDate", "criAgencyOwnedCenter")),
+    -- each schedule's regular and vacation care times, once a schedule
+    tm AS MATERIALIZED (SELECT q."ScheduleID", "rptaScheduleDayTimes"(q."ScheduleID", '01') reg, "rptaScheduleDayTimes"(q."ScheduleID", '02') vac
+                        FROM (SELECT DISTINCT "ScheduleID" FROM d) q)
     SELECT d."TimeSheetID", '*' || coalesce(d."TimeSheetID"::text, d."ScheduleID" || '-' || to_char(d."MonthStart", 'YYYYMM')) || '*', d."ScheduleID",
            'Schedule ' || d."ScheduleID", extract(month FROM d."MonthStart")::int, to_char(d."MonthStart", 'FMMonth YYYY'), g::timestamp,
            NOT coalesce("criBlank", false) AND g::date BETWEEN s."StartDate"::date AND coalesce(s."StopDate", 'infinity')::date,
-           reg.t[1], reg.t[2], reg.t[3], reg.t[4], reg.t[5], reg.t[6], reg.t[7], vac.t[1], vac.t[2], vac.t[3], vac.t[4], vac.t[5], vac.t[6], vac.t[7],
+           tm.reg[1], tm.reg[2], tm.reg[3], tm.reg[4], tm.reg[5], tm.reg[6], tm.reg[7], tm.vac[1], tm.vac[2], tm.vac[3], tm.vac[4], tm.vac[5], tm.vac[6], tm.vac[7],
            c."ChildID", c."FirstName", c."LastName", extract(year FROM age(d."MonthStart", c."BirthDate"))::int, f."FamilyID",
            CASE WHEN "criSortBy" = 2 THEN p."ProviderName" ELSE f."PrimaryLastName" END, f."PrimaryFirstName", pg."ProgramCode", p."ProviderID",
            p."ProviderName", p."ProviderAPID", pt."ProviderType", p."Phone",
@@ -1553,7 +1556,7 @@ LANGUAGE sql STABLE AS $$
                               s."WeeklyHoursRegular" weekly
                        FROM generate_series(1, 7) w) h ON true
     LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."FamilyFeeEffectiveDate" <= d."MonthStop" LIMIT 1) fee ON true
-    CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"(s."ScheduleID", '01') t) reg CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"(s."ScheduleID", '02') t) vac
+    JOIN tm ON tm."ScheduleID" = s."ScheduleID"
     -- the sheet's month laid out by day of the month (empty past its end) with whether the schedule covers each day
     CROSS JOIN LATERAL (SELECT array_agg(CASE WHEN x <= d."MonthStop" THEN x::timestamp END ORDER BY x) cal,
                                array_agg(CASE WHEN x <= d."MonthStop" THEN (NOT coalesce("criBlank", false) AND x BETWEEN s."StartDate"::date

@@ -1132,16 +1132,19 @@ RETURNS TABLE ("HasService" boolean, "Is3rdWed" boolean, "IsClosed" boolean, "Lo
                "CalendarDate" timestamp, "RegMon" text, "RegTue" text, "RegWed" text, "RegThu" text, "RegFri" text, "RegSat" text,
                "RegSun" text, "ChildName" text)
 LANGUAGE sql STABLE AS $$
+    WITH x AS MATERIALIZED (SELECT * FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays")),
+    -- each schedule's regular care times, once a schedule
+    reg AS MATERIALIZED (SELECT q.sid, "rptaScheduleDayTimes"(q.sid, '01') t FROM (SELECT DISTINCT (x.s)."ScheduleID" sid FROM x) q)
     SELECT x."HasService", extract(isodow FROM x.d) = 3 AND extract(day FROM x.d) BETWEEN 15 AND 21, false, (x.p)."ProviderName", x."ClassName", x."SortBy",
            (x.c)."ChildID", (x.p)."ProviderID", (x.s)."ClassroomID", extract(year FROM x.d)::int, extract(month FROM x.d)::int, (x.s)."ScheduleID",
            a."AgencyName", a."Address1", (x.f)."FamilyID", NULL::boolean, NULL::boolean, trim(to_char(x.d, 'Month')), a."Phone", (x.p)."Phone",
            (x.f)."PrimaryFirstName" || ' ' || (x.f)."PrimaryLastName", sp."FirstName", sp."LastName", a."City", a."State", a."ZipCode", (x.p)."Address1",
            (x.p)."Address2", (x.p)."City", (x.p)."State", (x.p)."ZipCode", x.d, reg.t[2], reg.t[3], reg.t[4], reg.t[5], reg.t[6], reg.t[7], reg.t[1],
            (x.c)."LastName" || ', ' || (x.c)."FirstName"
-    FROM "rpteSignInSheet"("criDivisionID", "criProviderID", "criClassroomID", "criChildCareCenter", "criStartDate", "criStopDate", "criSortBy", "criHideWeekendDays") x
+    FROM x
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     LEFT JOIN LATERAL "rptbSpecialist"((x.f)."FamilyID") sp ON true
-    CROSS JOIN LATERAL (SELECT "rptaScheduleDayTimes"((x.s)."ScheduleID", '01') t) reg
+    LEFT JOIN reg ON reg.sid = (x.s)."ScheduleID"
     ORDER BY 4, 5, 6, 7, 8, 9, 10, 11, 12, x.d
 $$;
 
