@@ -17,6 +17,7 @@ Public Class AbsenceTypeValidator
 
     Public Function Validate(ByRef recordToValidate As AbsenceType) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AbsenceType).Validate
         entityRecord = recordToValidate
+        IsValid = True
         ' Every validation runs, even after one fails, and any failure makes the result False.
         For Each Validation As ModelValidation.ValidationBase In Validations
             If Not Validation.Validate(entityRecord) Then
