@@ -20,6 +20,7 @@ Public Class AgeBracketValidator
 
     Public Function Validate(ByRef recordToValidate As AgeBracket) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AgeBracket).Validate
         entityRecord = recordToValidate
+        IsValid = True
         ' All rules run even after a failure, so the overlap query still runs when MaxAge is below
         ' MinAge.
         For Each Validation As ModelValidation.ValidationBase In Validations
