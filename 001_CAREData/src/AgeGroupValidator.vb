@@ -20,6 +20,7 @@ Public Class AgeGroupValidator
     Private entityRecord As AgeGroup
     Public Function Validate(ByRef recordToValidate As AgeGroup) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AgeGroup).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every check runs even after one fails. A single failure makes the result False.
         For Each v In Validations
