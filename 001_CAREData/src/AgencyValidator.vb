@@ -65,6 +65,7 @@ Public Class AgencyValidator
     ''' failure.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Agency) As Boolean Implements ICustomEntityValidator(Of Agency).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then
@@ -103,6 +104,8 @@ Public Class AgencyDeletionValidator
     ''' Message keeps the text of the last failing rule and stays empty when all rules pass.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Agency) As Boolean Implements ICustomEntityValidator(Of Agency).Validate
+        IsValid = True
+        Message = ""
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then
