@@ -57,10 +57,9 @@ Partial Public Class AttendanceSheetRepository
         ' A Nothing ID makes this comparison Nothing, which If treats as False. So Nothing,
         ' zero or a negative ID returns an empty string with no query.
         If childID > 0 Then
-            Return Entities.Children.Where(Function(c) c.ID = childID) _
+            Return If(Entities.Children.Where(Function(c) c.ID = childID) _
                 .Select(Function(i) i.FirstName + " " + i.LastName) _
-                .FirstOrDefault _
-                .ToString
+                .FirstOrDefault, "")
         Else
             Return ""
         End If
@@ -70,10 +69,9 @@ Partial Public Class AttendanceSheetRepository
         ' As with ChildName, a Nothing, zero or negative provider ID returns an empty string
         ' without a query.
         If providerID > 0 Then
-            Return Entities.Providers.Where(Function(p) p.ID = providerID) _
+            Return If(Entities.Providers.Where(Function(p) p.ID = providerID) _
                 .Select(Function(i) i.Name) _
-                .FirstOrDefault _
-                .ToString
+                .FirstOrDefault, "")
         Else
             Return ""
         End If
@@ -108,6 +106,7 @@ Partial Public Class AttendanceSheetRepository
         ''' </summary>
         Public Function Validate(ByRef entityToValidate As AttendanceSheet) As Boolean Implements CAREData.ModelValidation.ICustomEntityValidator(Of CAREData.AttendanceSheet).Validate
             Me.entityRecord = entityToValidate
+            IsValid = True
 
             For Each validation As ValidationBase In Validations
                 If Not (validation.Validate(entityRecord)) Then

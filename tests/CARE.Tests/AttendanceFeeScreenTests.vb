@@ -187,6 +187,8 @@ Public Class AttendanceFeeScreenTests
         ' The child's and the provider's names beside their IDs.
         Assert.Contains("""name"":""Kim Child", PageCalls.CallFill(Site, page, "ChildName", "ChildID", d.ChildID.ToString()))
         Assert.Contains("""name"":""Provider ", PageCalls.CallFill(Site, page, "providerName", "ProviderID", d.ProviderID.ToString()))
+        ' A Child ID that no child has gives an empty name.
+        Assert.Contains("""name"":""""", PageCalls.CallFill(Site, page, "ChildName", "ChildID", "999999999"))
         ' The provider's name fills once the child's fill has set Provider ID: a field a fill sets is changed, so what is on it fills.
         Assert.Matches("<input name=""ProviderID"" data-fill=""[^""]*/ChildProviderInfo""[^>]*data-on=""ChildID""", page)
         Assert.Contains("el.value !== was) el.dispatchEvent(new Event(""change""", Site.GetPage("/Scripts/care.js"))
