@@ -22,6 +22,7 @@ Public Class AttendanceSheetStatusValidator
 
     Public Function Validate(ByRef recordToValidate As AttendanceSheetStatus) As Boolean Implements ICustomEntityValidator(Of AttendanceSheetStatus).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every rule runs even after one fails, so each can report on the same record. A single
         ' failure makes the result False.
