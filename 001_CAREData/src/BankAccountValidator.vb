@@ -27,6 +27,7 @@ Public Class BankAccountValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As BankAccount) As Boolean Implements ICustomEntityValidator(Of BankAccount).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         For Each v In Validations
             If Not v.Validate(entityRecord) Then
