@@ -20,6 +20,7 @@ Public Class BillingCategoryValidator
     Private entityRecord As BillingCategory
     Public Function Validate(ByRef recordToValidate As BillingCategory) As Boolean Implements ModelValidation.ICustomEntityValidator(Of BillingCategory).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every check runs even after one fails. A single failure makes the result False.
         For Each v In Validations
