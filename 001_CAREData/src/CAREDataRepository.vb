@@ -873,13 +873,16 @@ Partial Public Class CAREDataRepository
         ' divisions come from UserDivisions for userID. The user's own DivisionID is excluded so
         ' it is not listed twice, and inactive divisions are left out.
         If SecurityRepository.FindObjectRights("AllDivisionsForm").CanView Then
-            d.AddRange((From i In Entities.Divisions
+            Dim extra As IQueryable(Of Division) = (From i In Entities.Divisions
                          Join s In Entities.UserDivisions
                             On i.ID Equals s.DivisionID
                          Where s.UserID = userID And
-                                i.ID <> u.DivisionID And
                                 i.Inactive = False
-                         Select i).ToList)
+                         Select i)
+            If u IsNot Nothing Then
+                extra = extra.Where(Function(i) i.ID <> u.DivisionID)
+            End If
+            d.AddRange(extra.ToList)
         End If
 
         Return d
@@ -1650,12 +1653,12 @@ Partial Public Class CAREDataRepository
     End Function
 
     ''' <summary>
-    ''' The loop rewrites Text on the entities the query returned, not on copies, so the change sits
-    ''' on objects tracked by the shared Entities context. Example: Type "A" with Text "Note" comes
+    ''' The loop rewrites Text on untracked entities loaded for this call, so the change does not
+    ''' reach the shared Entities context. Example: Type "A" with Text "Note" comes
     ''' back with Text "A | Note".
     ''' </summary>
     Public Function ScheduleMemo() As List(Of ScheduleMemo)
-        Dim q = (From e In Entities.ScheduleMemos
+        Dim q = (From e In Entities.ScheduleMemos.AsNoTracking()
                  Order By e.Type
                  Select e).ToList
 
