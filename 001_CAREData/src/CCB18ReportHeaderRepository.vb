@@ -38,6 +38,10 @@ Public Class CCB18ReportHeaderRepository
 
     Overrides Function Create(ByVal record As CCB18ReportHeader) As CCB18ReportHeader
 
+        If Not SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
+
         Entities.CCB18ReportHeaders.AddObject(record)
         Me.SaveChanges()
 
@@ -49,6 +53,8 @@ Public Class CCB18ReportHeaderRepository
 
         Entities.CCB18ReportHeaders.DeleteObject(record)
         Me.SaveChanges()
+
+        Return True
 
     End Function
 
