@@ -54,6 +54,8 @@ Public Class CDD801AReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject(record)
             SaveChanges()
+
+            Return True
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
