@@ -50,6 +50,7 @@ Public Class CalWORKsCaseloadReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
