@@ -26,6 +26,7 @@ Public Class CareTimeValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As CareTime) As Boolean Implements ICustomEntityValidator(Of CareTime).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         For Each v In Validations
             If Not v.Validate(entityRecord) Then
