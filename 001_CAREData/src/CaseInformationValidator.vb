@@ -72,10 +72,11 @@ Public Class CaseInformationValidator
 
 	''' <summary>
 	''' Every rule runs even after one fails, so all failing fields are reported together.
-	''' IsValid starts True in the constructor and is only ever cleared here.
+	''' IsValid is set True at the start of each call and cleared here when a rule fails.
 	''' </summary>
 	Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ICustomEntityValidator(Of Family).Validate
 		Family = familyToValidate
+		IsValid = True
 		For Each validation As ValidationBase In Validations
 			' Each rule receives the family ByRef through an Object. Whatever it leaves in obj
 			' is cast back and passed on to the next rule.
