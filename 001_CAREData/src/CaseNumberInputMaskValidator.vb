@@ -22,6 +22,7 @@ Public Class CaseNumberInputMaskValidator
 
     Public Function Validate(ByRef recordToValidate As CaseNumberInputMask) As Boolean Implements ICustomEntityValidator(Of CaseNumberInputMask).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' All rules run, and any failure makes Validate return False.
         For Each thisValidation In Me.Validations
