@@ -24,6 +24,7 @@ Public Class CaseNumberValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As CaseNumber) As Boolean Implements ICustomEntityValidator(Of CaseNumber).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         For Each v In Validations
             If Not v.Validate(entityRecord) Then
