@@ -21,6 +21,9 @@ Public Class CheckRepository
         Throw New Exception("Cannot add new payments to the provider payment history directly.  Please use the appropriate procedure.")
     End Function
     Public Function ClearBulk(startNum As Integer?, stopNum As Integer?) As Boolean
+        If Not SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
         Dim paramList As New List(Of SqlParameter)
         paramList.Add(New SqlParameter("@cristartNum", startNum))
         paramList.Add(New SqlParameter("@cristopNum", stopNum))
