@@ -80,8 +80,8 @@ Public Class ChildAbsenceRepository
             ' The division is looked up from the record's own child, which may differ from the
             ' child given to the constructor. An unknown child gives division 0.
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(record.ChildID), "Add") Then
-                ' This uses UserFamilyID from the constructor, not the family of record.ChildID.
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID) Then
+                ' This uses the family of record.ChildID, or UserFamilyID when that child is not found.
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, GetFamilyID(record.ChildID)) Then
                     If CustomPropertiesValidations.Validate(record) Then
                         If ChildAbsenceValidations.Validate(record) Then
                             Entities.ChildAbsences.AddObject(record)
@@ -119,10 +119,11 @@ Public Class ChildAbsenceRepository
         'Check to make sure the current user has delete rights to the family.
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(record.ChildID), "Delete") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, GetFamilyID(record.ChildID)) Then
 
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New CAREData.ModelValidation.ModelValidationException("You do not have permission to delete this family.")
                 End If
@@ -231,7 +232,7 @@ Public Class ChildAbsenceRepository
         'Check to make sure the current user has edit rights tot he family.
         If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(record.ChildID), "Edit") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, GetFamilyID(record.ChildID)) Then
 
                     If CustomPropertiesValidations.Validate(record) Then
 
@@ -288,8 +289,8 @@ Public Class ChildAbsenceRepository
         Dim LORIStartValue As Integer
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), DBNull.Value)
-            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), DBNull.Value)
+            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), Nothing)
+            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
         .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 2)
@@ -327,8 +328,8 @@ Public Class ChildAbsenceRepository
         Dim LORIStartValue As Integer
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), DBNull.Value)
-            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), DBNull.Value)
+            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), Nothing)
+            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
         .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 3)
@@ -350,6 +351,8 @@ Public Class ChildAbsenceRepository
                 LORIStartValue = LORIStartValue + AbsenceDays
             Next
             Return LORIStartValue
+        Else
+            Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
     End Function
     ''' <summary>
@@ -359,8 +362,8 @@ Public Class ChildAbsenceRepository
         Dim LORIStartValue As Integer
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), DBNull.Value)
-            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), DBNull.Value)
+            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), Nothing)
+            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
         .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 1)
@@ -393,8 +396,8 @@ Public Class ChildAbsenceRepository
         Dim LORIStartValue As Integer
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), DBNull.Value)
-            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), DBNull.Value)
+            Dim ProjectionStart As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart")), Nothing)
+            Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
         .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 4)
@@ -447,6 +450,17 @@ Public Class ChildAbsenceRepository
             Return child.Family.DivisionID
         Else
             Return 0
+        End If
+    End Function
+    ''' <summary>
+    ''' Returns the child's family ID, or UserFamilyID when the child is not found.
+    ''' </summary>
+    Private Function GetFamilyID(childID As Integer) As Integer
+        Dim child As Child = (From c In Entities.Children Where c.ID = childID).FirstOrDefault
+        If child IsNot Nothing Then
+            Return child.FamilyID
+        Else
+            Return UserFamilyID
         End If
     End Function
     ''' <summary>
