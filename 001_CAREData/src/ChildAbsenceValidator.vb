@@ -19,11 +19,12 @@ Public Class ChildAbsenceValidator
 
     Public Function Validate(ByRef childAbsenceToValidate As ChildAbsence) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ChildAbsence).Validate
         Me.ChildAbsence = childAbsenceToValidate
+        Me.IsValid = True
         ' Every check runs even after an earlier one fails, so none is skipped.
         For Each validation As ModelValidation.ValidationBase In Me.Validations
             If Not validation.Validate(Me.ChildAbsence) Then
-                ' IsValid is set to True only in the constructor and never reset, so after one
-                ' failed call every later call on this instance also returns False.
+                ' IsValid is set to True at the start of each call, so only a failed check
+                ' in this call makes it return False.
                 Me.IsValid = False
             End If
         Next
