@@ -37,6 +37,7 @@ Public Class ChildEmergencyContactRepository
     End Function
 
     Public Function FindFamilyContact(id As Integer, childID As Integer) As ChildEmergencyContact
+        If Not SecurityValidations.HasViewRights(CannotViewMessage) Then Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         ' The id must be one of the rows the procedure returns for childID, since FamContact is
         ' read without a Nothing check.
         Dim FamContact = Entities.ChildEmergencyContact_lstContact(childID).Where(Function(e) e.ID = id).FirstOrDefault
@@ -136,7 +137,8 @@ Public Class ChildEmergencyContactRepository
     Function ParentsList(ChildID As Integer) As List(Of Object)
         'Ticket #1710
         'only show primary and secondary parent
-        Dim PrimaryParent As Family = Entities.Families.Where(Function(e) e.ID = ChildID).FirstOrDefault
+        Dim FamilyID As Integer = Entities.Children.Where(Function(e) e.ID = ChildID).Select(Function(c) c.FamilyID).FirstOrDefault
+        Dim PrimaryParent As Family = Entities.Families.Where(Function(e) e.ID = FamilyID).FirstOrDefault
         ' IDs 1 and 2 stand for the primary and secondary parent. A name that is exactly one space
         ' shows a placeholder label, while an empty string is returned unchanged.
         Return New List(Of Object) From {
