@@ -27,6 +27,7 @@ Public Class ChildEmergencyContactValidator
     Public Function Validate(ByRef contactToValidate As ChildEmergencyContact) As Boolean Implements ICustomEntityValidator(Of ChildEmergencyContact).Validate
 
         Me.ChildEmergencyContact = contactToValidate
+        Me.IsValid = True
 
         ' Every rule runs, with no early exit, so one failing number does not stop the other two
         ' from being checked.
