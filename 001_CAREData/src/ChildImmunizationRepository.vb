@@ -164,6 +164,10 @@ Public Class ChildImmunizationRepository : Inherits EntityListRepository(Of Chil
     ''' leaves its properties at their defaults.
     ''' </summary>
     Public Function RequiredVaccines(ByVal ChildID As Integer) As ChildRequiredImmunization
+        If Not SecurityValidations.HasViewRights(CannotViewMessage) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
+
         Dim firstPolioSeries = (From e In Entities.ChildImmunizations.Include("Immunization")
                                 Where e.ChildID = ChildID And e.Immunization.Code = "01"
                                 Select e Order By e.ImmunizationDate).ToList
