@@ -34,6 +34,7 @@ Public Class ChildImmunizationValidator
     Public Function Validate(ByRef childAbsenceToValidate As ChildImmunization) As Boolean Implements ICustomEntityValidator(Of ChildImmunization).Validate
         'Set argument object to class-level variable so it can be accessed 
         Me.ChildAbsence = childAbsenceToValidate
+        IsValid = True
 
         ' Every rule runs, even after one fails. A passing rule never sets IsValid back to True.
         For Each Validation As ValidationBase In Validations
