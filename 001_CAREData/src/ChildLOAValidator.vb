@@ -30,6 +30,7 @@ Public Class ChildLOAValidator
     Public Function Validate(ByRef entityToValidate As ChildLOA) As Boolean Implements ICustomEntityValidator(Of ChildLOA).Validate
         'Set argument object to class-level variable so it can be accessed 
         Me.ChildLOA = entityToValidate
+        IsValid = True
 
         ' All rules run even after a failure. A pass never resets IsValid to True.
         For Each Validation As ValidationBase In Validations
