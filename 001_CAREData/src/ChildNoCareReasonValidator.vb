@@ -32,6 +32,7 @@ Public Class ChildNoCareReasonValidator
     Public Function Validate(ByRef entityToValidate As ChildNoCareReason) As Boolean Implements ICustomEntityValidator(Of ChildNoCareReason).Validate
         'Set argument object to class-level variable so it can be accessed 
         Me.ChildNoCareReason = entityToValidate
+        IsValid = True
 
         ' All rules run even after a failure, so later rules still check the record. A pass never
         ' resets IsValid to True.
