@@ -188,13 +188,13 @@ Public Class ChildProgramRepository
                 ' Two ranges overlap when each one starts on or before the other one stops. For
                 ' example, a new program from 1 to 31 March matches an existing one from 15 March
                 ' to 30 April. An equal boundary day also counts as an overlap.
-                overlapPrograms = overlapPrograms.Where(Function(s) startDate <= s.StopDate Or s.StopDate = Nothing)
+                overlapPrograms = overlapPrograms.Where(Function(s) startDate <= s.StopDate Or s.StopDate Is Nothing)
             End If
             ' Current program stop date is between existing program start and stop dates
             If stopDate.HasValue Then
                 ' When the new program has no start or stop date, the filter on that side is
                 ' skipped. The range is then treated as open on that end.
-                overlapPrograms = overlapPrograms.Where(Function(s) stopDate >= s.StartDate Or s.StartDate = Nothing)
+                overlapPrograms = overlapPrograms.Where(Function(s) stopDate >= s.StartDate Or s.StartDate Is Nothing)
             End If
 
             Return overlapPrograms.ToList
