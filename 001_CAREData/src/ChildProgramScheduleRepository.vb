@@ -72,7 +72,7 @@ Public Class ChildProgramScheduleRepository
                         'Pay type to R=01 or P=02
                         Dim payType As String = IIf(recordToValidate.PaymentType = "R", "01", "02")
                         Entities.UpdateChildProgramSchedule(recordToValidate.ScheduleID, childID, recordToValidate.StartDate, recordToValidate.StopDate, payType, OldProgramID, recordToValidate.ProgramID, UserID)
-                        Update = Find(childID)
+                        Update = List(childID).Where(Function(s) s.ScheduleID = recordToValidate.ScheduleID).FirstOrDefault()
                     Else
                         Throw New CAREData.ModelValidation.ModelValidationException(Me.UpdateExceptionMessage)
                     End If
