@@ -24,6 +24,7 @@ Public Class ChildProgramScheduleValidator
 
     Public Function Validate(ByRef childAbsenceToValidate As ChildProgramSchedule) As Boolean Implements ICustomEntityValidator(Of ChildProgramSchedule).Validate
         ChildProgramSchedule = childAbsenceToValidate
+        IsValid = True
 
         'Validate Base Rules
         For Each valrule In Validations
