@@ -24,6 +24,7 @@ Public Class ChildProgramValidator
 
     Public Function Validate(ByRef childAbsenceToValidate As ChildProgram) As Boolean Implements ICustomEntityValidator(Of ChildProgram).Validate
         ChildProgram = childAbsenceToValidate
+        IsValid = True
         ' Every rule runs even after one fails, so all messages are collected in one pass.
         For Each v In Validations
             If Not v.Validate(Me.ChildProgram) Then
