@@ -150,6 +150,7 @@ Public Class ChildRaceValidator
 
     Public Shadows Function Validate(ByRef eligibilityToValidate As ChildRace) As Boolean Implements ICustomEntityValidator(Of ChildRace).Validate
         race = eligibilityToValidate
+        IsValid = True
 
         For Each v In Validations
 
