@@ -157,6 +157,7 @@ Public Class ChildRepository
                     If ChildDeletionValidations.Validate(child) Then
                         Entities.DeleteObject(child)
                         SaveChanges()
+                        Return True
                     Else
                         Throw New ModelValidation.ModelValidationException(ChildDeletionValidations.Message)
                     End If
@@ -379,7 +380,7 @@ Public Class ChildRepository
                                           userID
                                           ).ToList()).AsQueryable()
         Catch ex As Exception
-            result = (New List(Of SearchChildResult)).AsQueryable()
+            Throw
         End Try
 
 
@@ -413,33 +414,41 @@ Public Class ChildRepository
     Public Function UpdateCD9608(ByVal child As Child) As Child
         If CD9608SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(child.ID, "Child"), "Edit") Then
-                If CustomPropertiesValidations.Validate(child) Then
-                    If CD9608Validations.Validate(child) Then
-                        SaveChanges()
-                        Return child
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, child.FamilyID) Then
+                    If CustomPropertiesValidations.Validate(child) Then
+                        If CD9608Validations.Validate(child) Then
+                            SaveChanges()
+                            Return child
+                        Else
+                            Throw New ModelValidation.ModelValidationException("There was a problem trying to update the child information.  Please review the errors below:")
+                        End If
                     Else
-                        Throw New ModelValidation.ModelValidationException("There was a problem trying to update the child information.  Please review the errors below:")
+                        Throw New ModelValidation.ModelValidationException(CustomPropertiesValidations.ErrorSummary)
                     End If
                 Else
-                    Throw New ModelValidation.ModelValidationException(CustomPropertiesValidations.ErrorSummary)
+                    Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for this child.")
                 End If
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
             End If
         Else
-            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(CD9608SecurityValidations.ErrorSummary)
         End If
     End Function
 
     Public Function UpdateEmergencyContactInfo(ByVal child As Child) As Child
         If EmergencyContactInfoSecurityValidations.HasEditRights("You do not have premission to edit child emergency contact Information", 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(child.ID, "Child"), "Edit") Then
-                If CustomPropertiesValidations.Validate(child) Then
-                    SaveChanges()
-                    Return child
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, child.FamilyID) Then
+                    If CustomPropertiesValidations.Validate(child) Then
+                        SaveChanges()
+                        Return child
 
+                    Else
+                        Throw New ModelValidation.ModelValidationException(CustomPropertiesValidations.ErrorSummary)
+                    End If
                 Else
-                    Throw New ModelValidation.ModelValidationException(CustomPropertiesValidations.ErrorSummary)
+                    Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for this child.")
                 End If
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
@@ -772,7 +781,7 @@ Public Class ChildRepository
         Dim results As New List(Of String)
 
         Dim ageasofdate As Object = Utilities.DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("ChildAgeAsOfDate"), Nothing)
-        Dim newprojectionstart As Object = Utilities.DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart"), 0)
+        Dim newprojectionstart As Object = Utilities.DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStart"), Nothing)
         Dim minyear = DatePart("yyyy", newprojectionstart) 'Getting minyear from projection start in System Options.
 
         If ChildDOB.HasValue Then
