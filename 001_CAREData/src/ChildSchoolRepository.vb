@@ -88,8 +88,8 @@ Public Class ChildSchoolRepository
 
   Function DateRangeOverlap(StartDate As String, StopDate As String, ByVal ID As Integer, ByVal ChildID As Integer) As Integer
     ' An empty string means no date. Text that is not a date makes CDate throw.
-    Dim dStartDate As Date? = If(StartDate = "", Nothing, CDate(StartDate))
-    Dim dStopDate As Date? = If(StopDate = "", Nothing, CDate(StopDate))
+    Dim dStartDate As Date? = If(StartDate = "", CType(Nothing, Date?), CDate(StartDate))
+    Dim dStopDate As Date? = If(StopDate = "", CType(Nothing, Date?), CDate(StopDate))
 
     ' Empty dates reach the database as no date rather than a parsed value. An empty result gives
     ' the type's default.
@@ -160,6 +160,7 @@ Public Class ChildSchoolValidator
 
   Public Function Validate(ByRef eligibilityToValidate As ChildSchool) As Boolean Implements ICustomEntityValidator(Of ChildSchool).Validate
     school = eligibilityToValidate
+    Me.IsValid = True
 
     For Each validation In Validations
       ' Every validation runs, even after one fails, so all messages are gathered.
