@@ -111,6 +111,7 @@ Public Class ChildSpecialNeedRepository
                     'only update status field if all special needs have been deleted, otherwise coming in to remove one special need
                     'if child has multiple special needs, this field is set to back to 'no'
                     If HasSpecialNeeds(record.ChildID) = Nothing Then SetSpecialNeeds(record.ChildID)
+                    Return True
                 Else
                     Throw New ModelValidationException("You do not have permission to delete this family.")
                 End If
