@@ -19,6 +19,7 @@ Public Class ChildStatusEntryValidator : Inherits ModelValidation.ValidatorBase
     Private ChildStatusEntry As ChildStatusEntry
     Public Function Validate(ByRef entityToValidate As ChildStatusEntry) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ChildStatusEntry).Validate
         Me.ChildStatusEntry = entityToValidate
+        Me.IsValid = True
         For Each v In Validations
             If Not v.Validate(Me.ChildStatusEntry) Then Me.IsValid = False
         Next
