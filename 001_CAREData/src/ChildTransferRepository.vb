@@ -76,9 +76,13 @@ Public Class ChildTransferRepository
     ''' Returns transfers out of FamilyID, filtered by TransferDate against EffectiveDate.
     ''' </summary>
     Public Function ListByFamily(FamilyID As Integer, EffectiveDate? As Date) As List(Of ChildTransfer)
-        Return (From e In Entities.ChildTransfers.Include("FromFamily").Include("ToFamily").Include("Child")
-                Where (e.FamilyIDFrom = FamilyID And (e.TransferDate <= EffectiveDate Or EffectiveDate = Nothing))
-                Select e).ToList
+        If SecurityValidations.HasViewRights(CannotViewMessage) Then
+            Return (From e In Entities.ChildTransfers.Include("FromFamily").Include("ToFamily").Include("Child")
+                    Where (e.FamilyIDFrom = FamilyID And (e.TransferDate <= EffectiveDate Or EffectiveDate Is Nothing))
+                    Select e).ToList
+        Else
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
     End Function
 
     ''' <summary>
@@ -136,7 +140,7 @@ Public Class ChildTransferRepository
 
                             ' The created transfer is read back from the child's transfer list,
                             ' not taken from record.
-                            newFamily = List(record.ChildID).LastOrDefault
+                            newFamily = List(record.ChildID).OrderBy(Function(t) t.ID).LastOrDefault
                         Else
                             Throw New ModelValidation.ModelValidationException(CreateExceptionMessage)
                         End If
