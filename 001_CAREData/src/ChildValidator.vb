@@ -24,6 +24,8 @@ Public Class ChildDeletionValidator
 
     Public Function Validate(ByRef recordToValidate As Child) As Boolean Implements ICustomEntityValidator(Of Child).Validate
         Me.recordToValidate = recordToValidate
+        Me.IsValid = True
+        Message = ""
         ' Every rule runs even after one fails. With several rules, the message from the later
         ' failure wins.
         For Each validation As ValidationBase In Me.Validations
