@@ -48,6 +48,7 @@ Public Class CW115ReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -130,6 +131,7 @@ Public Class CW115ReportHeaderValidator
 
     Public Function Validate(ByRef eligibilityToValidate As CW115ReportHeader) As Boolean Implements ICustomEntityValidator(Of CW115ReportHeader).Validate
 
+        IsValid = True
         entityRecord = eligibilityToValidate
 
         For Each validator As ValidationBase In Validations
@@ -397,6 +399,7 @@ Public Class ScheduleComplianceValidator
     Public Function Validate(ByRef recordToValidate As ScheduleCompliance) As Boolean Implements ICustomEntityValidator(Of ScheduleCompliance).Validate
 
 
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations
