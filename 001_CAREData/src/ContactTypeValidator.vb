@@ -12,7 +12,7 @@ Public Class ContactTypeValidator
 
     Public Sub New(ByRef repository As ContactTypeRepository)
         MyBase.new()
-        ' Only Validate ever clears IsValid, and it is set True only here.
+        ' Only Validate ever clears IsValid; it starts True here and at each Validate.
         Me.IsValid = True
         Me.Validations = New List(Of ValidationBase)
         Me.repository = repository
@@ -21,6 +21,7 @@ Public Class ContactTypeValidator
 
     Public Function Validate(ByRef recordToValidate As ContactType) As Boolean Implements ICustomEntityValidator(Of ContactType).Validate
         entityRecord = recordToValidate
+        Me.IsValid = True
         With entityRecord
             For Each validation In Validations
                 ' Every validation runs, with no early exit, so each rule gets its own check.
