@@ -66,6 +66,7 @@ Public Class DirectDepositAccountTypeValidator
 
     Public Function Validate(ByRef recordToValidate As DirectDepositAccountType) As Boolean Implements ICustomEntityValidator(Of DirectDepositAccountType).Validate
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then Me.IsValid = False
         Next
