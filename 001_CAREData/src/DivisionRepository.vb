@@ -90,6 +90,7 @@ Public Class DivisionValidator
 
     Public Function Validate(ByRef recordToValidate As Division) As Boolean Implements ICustomEntityValidator(Of Division).Validate
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then Me.IsValid = False
         Next
