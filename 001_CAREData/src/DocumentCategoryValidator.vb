@@ -22,9 +22,10 @@ Public Class DocumentCategoryValidator
 
     Public Function Validate(ByRef recordToValidate As DocumentCategory) As Boolean Implements ICustomEntityValidator(Of DocumentCategory).Validate
         entityRecord = recordToValidate
+        Me.IsValid = True
         With entityRecord
             For Each validation In Validations
-                ' IsValid is only ever cleared here, never set back to True.
+                ' IsValid is set to True at the start of each call and cleared here on a failed rule.
                 If Not validation.Validate(entityRecord) Then Me.IsValid = False
             Next
         End With
