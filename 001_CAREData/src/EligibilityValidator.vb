@@ -12,7 +12,7 @@ Public Class EligibilityValidator
 
     Public Sub New(ByRef repository As EligibilityRepository)
         MyBase.New()
-        ' IsValid starts True here and Validate only ever clears it.
+        ' IsValid starts True here and Validate resets it for each record.
         Me.IsValid = True
         Me.Validations = New List(Of ValidationBase)
         Me.repository = repository
@@ -21,6 +21,7 @@ Public Class EligibilityValidator
 
     Public Function Validate(ByRef recordToValidate As Eligibility) As Boolean Implements ICustomEntityValidator(Of Eligibility).Validate
         entityRecord = recordToValidate
+        Me.IsValid = True
         With entityRecord
             For Each validation In Validations
                 ' Every rule runs, without stopping at the first failure.
