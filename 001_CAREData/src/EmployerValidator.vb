@@ -25,6 +25,7 @@ Public Class EmployerValidator
            Implements ModelValidation.ICustomEntityValidator(Of Employer).Validate
 
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation In Validations
             If Not validation.Validate(Me.entityRecord) Then
                 Me.IsValid = False
