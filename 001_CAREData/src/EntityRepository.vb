@@ -92,11 +92,11 @@ Public MustInherit Class EntityRepository(Of T)
             dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID)
             levelName = "Family"
         End If
-        ' When both IDs are set, this result replaces the family result, so only the provider
-        ' restriction decides. levelName is only empty when neither ID is set, and in that case
+        ' When both IDs are set, this result is combined with the family result, so both
+        ' restrictions must allow the add. levelName is only empty when neither ID is set, and in that case
         ' dataRestrictionsOk stays True and the message that uses it is never built.
         If UserProviderID > 0 Then
-            dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID)
+            dataRestrictionsOk = dataRestrictionsOk And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID)
             levelName = "Provider"
         End If
         ' VB Or evaluates both sides, so HasAddRights still runs and can update ErrorSummary even
@@ -160,7 +160,7 @@ Public MustInherit Class EntityRepository(Of T)
             levelName = "Family"
         End If
         If UserProviderID > 0 Then
-            dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID)
+            dataRestrictionsOk = dataRestrictionsOk And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID)
             levelName = "Provider"
         End If
         ' With no override, the form-level add right is always required.
@@ -205,7 +205,7 @@ Public MustInherit Class EntityRepository(Of T)
             levelName = "Family"
         End If
         If UserProviderID > 0 Then
-            dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, UserProviderID)
+            dataRestrictionsOk = dataRestrictionsOk And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, UserProviderID)
             levelName = "Provider"
         End If
         ' Delete performs the same division and restriction checks as Create, with the Delete
@@ -247,7 +247,7 @@ Public MustInherit Class EntityRepository(Of T)
             levelName = "Family"
         End If
         If UserProviderID > 0 Then
-            dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, UserProviderID)
+            dataRestrictionsOk = dataRestrictionsOk And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, UserProviderID)
             levelName = "Provider"
         End If
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
@@ -362,15 +362,15 @@ Public MustInherit Class EntityRepository(Of T)
         Dim levelName As String
         Dim rightsOk As Boolean = True
         Dim dataRestrictionsOk As Boolean = True
-        ' These checks use the Edit action. When both family and provider IDs are set, the
-        ' provider result is the one that decides, as in Create.
+        ' These checks use the Edit action. When both family and provider IDs are set, both
+        ' restrictions must allow the edit, as in Create.
         If familyDivisionID > 0 Then rightsOk = SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Edit") 'familyDivisionID > 0 Means a Family or a Provider
         If UserFamilyID > 0 Then
             dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, UserFamilyID)
             levelName = "Family"
         End If
         If UserProviderID > 0 Then
-            dataRestrictionsOk = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 1, UserProviderID)
+            dataRestrictionsOk = dataRestrictionsOk And SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 1, UserProviderID)
             levelName = "Provider"
         End If
         If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
