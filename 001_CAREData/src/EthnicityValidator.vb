@@ -21,6 +21,7 @@ Public Class EthnicityValidator
     Public Function Validate(ByRef recordToValidate As Ethnicity) As Boolean Implements ICustomEntityValidator(Of Ethnicity).Validate
 
         entityRecord = recordToValidate
+        IsValid = True
 
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
