@@ -5,6 +5,7 @@ Public Module ExcelPackageExtensions
     Public Function ToDataTable(ByVal package As ExcelPackage) As DataTable
         Dim worksheet As ExcelWorksheet = package.Workbook.Worksheets.First()
         Dim table As New DataTable()
+        If worksheet.Dimension Is Nothing Then Return table
         ' Row 1 supplies the column names, trimmed, and its width sets how many cells every data
         ' row reads. Duplicate header texts make Columns.Add throw.
         For Each firstRowCell As ExcelRangeBase In worksheet.Cells(1, 1, 1, worksheet.Dimension.[End].Column)
