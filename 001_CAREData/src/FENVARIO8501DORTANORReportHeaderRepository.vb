@@ -40,9 +40,8 @@ Public Class FENVARIO8501DORTANORReportHeaderRepository
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Entities.FENVARIO8501DORTANORReportHeader.AddObject(record)
             SaveChanges()
-            ' Find checks view rights and matches on division only. A user with add but no view
-            ' rights gets an exception after the insert is saved.
-            Return Find(record.DivisionID)
+            ' The saved record is returned as inserted.
+            Return record
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
@@ -52,6 +51,7 @@ Public Class FENVARIO8501DORTANORReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
@@ -89,7 +89,7 @@ Public Class FENVARIO8501DORTANORReportHeaderRepository
         If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             ' record is not attached here. Only changes Entities is already tracking are saved.
             SaveChanges()
-            Return Find(record.DivisionID)
+            Return FindbyProgramGroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
