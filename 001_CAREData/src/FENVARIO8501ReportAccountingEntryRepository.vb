@@ -55,9 +55,8 @@ Public Class FENVARIO8501ReportAccountingEntryRepository
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Entities.FENVARIO8501ReportAccountingEntries.AddObject(record)
             SaveChanges()
-            ' The result is read again by fiscal year and division only. ProgramGroupID plays no
-            ' part in which row comes back.
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            ' The result is read again by fiscal year, division and program group.
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -72,6 +71,7 @@ Public Class FENVARIO8501ReportAccountingEntryRepository
             ' runs.
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -119,7 +119,7 @@ Public Class FENVARIO8501ReportAccountingEntryRepository
             ' record. Edits must be made on an entity taken from this context, since the record is
             ' used only to read the row again afterwards.
             SaveChanges()
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
