@@ -36,9 +36,9 @@ Public Class FENVARIO8501ReportHeaderRepository
             ' leaves the context untouched.
             Entities.FENVARIO8501ReportHeader.AddObject(record)
             SaveChanges()
-            ' The result is read again by DivisionID alone, so another program group's header in
-            ' that division can come back. Find also checks view rights after the row is saved.
-            Return Find(record.DivisionID)
+            ' The result is read again by DivisionID and ProgramGroupID. FindByprogramgroup also
+            ' checks view rights after the row is saved.
+            Return FindByprogramgroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -53,6 +53,7 @@ Public Class FENVARIO8501ReportHeaderRepository
             ' runs.
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -109,9 +110,9 @@ Public Class FENVARIO8501ReportHeaderRepository
 
         If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             ' Commits every pending change on the shared context, not just this record. The record
-            ' is used only to read the header again by DivisionID.
+            ' is used only to read the header again by DivisionID and ProgramGroupID.
             SaveChanges()
-            Return Find(record.DivisionID)
+            Return FindByprogramgroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
