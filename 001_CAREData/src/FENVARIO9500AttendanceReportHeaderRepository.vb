@@ -35,9 +35,9 @@ Public Class FENVARIO9500AttendanceReportHeaderRepository
             ' leaves the context untouched.
             Entities.FENVARIO9500AttendanceReportHeaders.AddObject(record)
             SaveChanges()
-            ' Find runs its own view check. A caller with add rights but no view rights gets the
+            ' FindbyProgramGroup runs its own view check. A caller with add rights but no view rights gets the
             ' exception after the row has already been saved.
-            Return Find(record.DivisionID)
+            Return FindbyProgramGroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -52,6 +52,7 @@ Public Class FENVARIO9500AttendanceReportHeaderRepository
             ' runs.
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -107,9 +108,9 @@ Public Class FENVARIO9500AttendanceReportHeaderRepository
 
         If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             ' Commits every pending change on the shared context, not just this record. Without
-            ' view rights the save still happens before Find throws.
+            ' view rights the save still happens before FindbyProgramGroup throws.
             SaveChanges()
-            Return Find(record.DivisionID)
+            Return FindbyProgramGroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
