@@ -40,9 +40,9 @@ Public Class FENVARIO9500DORTANORReportAccountingEntryRepository
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Entities.FENVARIO9500DORTANORReportAccountingEntries.AddObject(record)
             SaveChanges()
-            ' Returns the entry read back by fiscal year and division after saving, not the object
-            ' that was passed in.
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            ' Returns the entry read back by fiscal year, division and program group after saving,
+            ' not the object that was passed in.
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -51,6 +51,7 @@ Public Class FENVARIO9500DORTANORReportAccountingEntryRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -83,7 +84,7 @@ Public Class FENVARIO9500DORTANORReportAccountingEntryRepository
             ' Saves every pending change on the shared context. The record is not attached here,
             ' so it must already be tracked by it.
             SaveChanges()
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
