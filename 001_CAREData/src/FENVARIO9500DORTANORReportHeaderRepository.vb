@@ -39,10 +39,9 @@ Public Class FENVARIO9500DORTANORReportHeaderRepository
         If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Entities.FENVARIO9500DORTANORReportHeader.AddObject(record)
             SaveChanges()
-            ' The re-read goes through Find, so it also needs view rights. It returns the first
-            ' header for the division, which may not be the one just added when several program
-            ' groups share a division.
-            Return Find(record.DivisionID)
+            ' The re-read goes through FindbyProgramGroup, so it also needs view rights. It returns
+            ' the header for the record's division and program group.
+            Return FindbyProgramGroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
@@ -52,6 +51,7 @@ Public Class FENVARIO9500DORTANORReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
@@ -89,7 +89,7 @@ Public Class FENVARIO9500DORTANORReportHeaderRepository
             ' Nothing attaches record here. Its edits are saved only if Entities already tracks
             ' it, for example after Edit or Find on this instance.
             SaveChanges()
-            Return Find(record.DivisionID)
+            Return FindbyProgramGroup(record.DivisionID, record.ProgramGroupID)
         Else
             Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
         End If
