@@ -55,9 +55,9 @@ Public Class FENVARIO9500ReportAccountingEntryRepository
             Entities.FENVARIO9500ReportAccountingEntries.AddObject(record)
             SaveChanges()
 
-            ' Re-read by fiscal year and division rather than through Find, because Find keys on
-            ' division alone and ignores the year.
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            ' Re-read by fiscal year, division and program group rather than through Find, because
+            ' Find keys on division alone and ignores the year.
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
 
             'Invalid add rights
@@ -75,6 +75,7 @@ Public Class FENVARIO9500ReportAccountingEntryRepository
             'Delete
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         Else
 
             'Invalid delete rights
@@ -142,7 +143,7 @@ Public Class FENVARIO9500ReportAccountingEntryRepository
             SaveChanges()
             ' record itself is not attached here. Only edits that Entities already tracks are
             ' saved.
-            Return FindByFiscal(record.FiscalYear, record.DivisionID)
+            Return FindByFiscalProgramGroup(record.FiscalYear, record.DivisionID, record.ProgramGroupID)
         Else
 
             'Invalid edit rights
