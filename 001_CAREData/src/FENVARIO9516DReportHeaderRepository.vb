@@ -31,6 +31,7 @@ Public Class FENVARIO9516DReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject([record])
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
