@@ -2727,7 +2727,7 @@ Public Class Family
             Dim primarySpecialist = FamilySpecialists.Where(Function(ps) ps.PrimarySpecialist = True).FirstOrDefault
             ' When no flagged entry is found, the result is "". Otherwise the name comes from the
             ' Specialist navigation on that entry.
-            Return If(primarySpecialist Is Nothing, "", If(primarySpecialist.SpecialistReference Is Nothing, "", primarySpecialist.Specialist.Name))
+            Return If(primarySpecialist Is Nothing, "", If(primarySpecialist.Specialist Is Nothing, "", primarySpecialist.Specialist.Name))
         End Get
     End Property
 End Class
