@@ -40,7 +40,7 @@ Public Class FamilyATSLoginRepository
                     Where l.ID = id
                     Select l).FirstOrDefault
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
 
     End Function
@@ -56,7 +56,7 @@ Public Class FamilyATSLoginRepository
                     Select l
                     Order By l.Login).ToList
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -64,7 +64,7 @@ Public Class FamilyATSLoginRepository
         If (Me.FamilyATSLoginSecurityValidations.HasAddRights(Me.CannotAddMessage, 0)) Then
             Return MyBase.Create(record)
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
 
     End Function
@@ -73,7 +73,7 @@ Public Class FamilyATSLoginRepository
         If (Me.FamilyATSLoginSecurityValidations.HasEditRights(Me.CannotEditMessage, 0)) Then
             Return MyBase.Edit(id)
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -81,7 +81,7 @@ Public Class FamilyATSLoginRepository
         If (Me.FamilyATSLoginSecurityValidations.HasEditRights(Me.CannotEditMessage, 0)) Then
             Return MyBase.Update(record)
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -89,7 +89,7 @@ Public Class FamilyATSLoginRepository
         If (Me.FamilyATSLoginSecurityValidations.HasDeleteRights(Me.CannotDeleteMessage, 0)) Then
             Return MyBase.Delete(record)
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.FamilyATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
