@@ -21,6 +21,7 @@ Public Class FamilyATSLoginValidator
     Private FamilyATSLogin As FamilyATSLogin
     Public Function Validate(ByRef ATSLoginToValidate As FamilyATSLogin) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyATSLogin).Validate
         Me.FamilyATSLogin = ATSLoginToValidate
+        Me.IsValid = True
 
         ' Every validation runs even after one fails, so all failing messages are gathered in a
         ' single pass.
