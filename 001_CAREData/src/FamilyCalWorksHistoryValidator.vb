@@ -33,6 +33,7 @@ Public Class FamilyCalWorksHistoryValidator
         Implements ModelValidation.ICustomEntityValidator(Of CAREData.FamilyCalWorksHistory_Detail).Validate
 
         Me.record = recordToValidate
+        Me.IsValid = True
 
         ' Every validation runs even after one fails. There is no early exit.
         For Each validation In Validations
