@@ -70,7 +70,7 @@ Public Class FamilyCaseNoteRepository
                 Dim values = query.Split(",")
                 ' If either of the first two fields has a value, the whole query string is
                 ' passed on; otherwise an empty string is sent. For example, "," sends "".
-                If values(0) <> "" Or values(1) <> "" Then
+                If values(0) <> "" OrElse values(1) <> "" Then
                     caseNotes = Entities.Family_lstNotes(parentId, query).ToList()
                 Else
                     caseNotes = Entities.Family_lstNotes(parentId, "").ToList()
@@ -83,6 +83,7 @@ Public Class FamilyCaseNoteRepository
                     Return caseNotes.Where(Function(e) e.FamilyNoteType.Code = "01").ToList()
                 End If
             End If
+            Return caseNotes
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -163,11 +164,12 @@ Public Class FamilyCaseNoteValidator
     End Sub
 
     ''' <summary>
-    ''' IsValid is set to True only in the constructor. Once any note fails, every later call on
-    ''' this validator returns False.
+    ''' IsValid is set to True at the start of each call. The result depends only on the note
+    ''' passed to this call.
     ''' </summary>
     Public Function Validate(ByRef casenoteToValidate As FamilyCaseNote) As Boolean Implements ICustomEntityValidator(Of FamilyCaseNote).Validate
         FamilyCaseNote = casenoteToValidate
+        IsValid = True
         For Each validator In Validations
             If Not validator.Validate(FamilyCaseNote) Then
                 IsValid = False
