@@ -92,8 +92,8 @@ Public Class FamilyCaseNumberRepository
 
     Public Function DateRangeOverlap(StartDate As String, StopDate As String, ID As Integer, FamilyID As Integer) As Integer
 
-        Dim SDate As Date? = If(StartDate = "", Nothing, CDate(StartDate))
-        Dim EDate As Date? = If(StopDate = "", Nothing, CDate(StopDate))
+        Dim SDate As Date? = If(StartDate = "", CType(Nothing, Date?), CDate(StartDate))
+        Dim EDate As Date? = If(StopDate = "", CType(Nothing, Date?), CDate(StopDate))
 
         Return Entities.ValidateCaseNumberDates(FamilyID, If(SDate = Nothing, Nothing, SDate),
                                     If(EDate = Nothing, Nothing, EDate), ID).FirstOrDefault
