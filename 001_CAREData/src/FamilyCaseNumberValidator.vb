@@ -77,6 +77,7 @@ Public Class FamilyCaseNumberValidator
         Implements CAREData.ModelValidation.ICustomEntityValidator(Of CAREData.FamilyCaseNumber).Validate
 
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
 
         ' Every validation runs even after one fails. There is no early exit.
         For Each validation In Validations
