@@ -94,7 +94,7 @@ Public Class FamilyComplianceRepository
         Dim specialistUser As SpecialistUser = MyBase.Entities.SpecialistUsers.Include("Specialist").Where(Function(su) su.User.ID = MyBase.UserID).FirstOrDefault
         If IsNothing(specialistUser) Then Return New List(Of NormalizedReminder)
         Dim expireDate As Date = Date.Now.AddDays(specialistUser.ExpirationNotice)
-        Dim familyCurrentAndOverdueCompliance As List(Of NormalizedReminder) = MyBase.Entities.FamilyCompliances.Include("Specialist").Where(Function(e) If(e.SpecialistID = specialistUser.Specialist.ID, False)).Select(Function(c) New With {.c = c, .reminder = New NormalizedReminder With {.ID = c.ID, .FamilyID = c.FamilyID, .Family = c.Family, .Specialist = c.Specialist, .DueDate = c.DueDate, .CompletionDate = c.FamilyComplianceTasks.Select(Function(ct) ct.CompletionDate).Max, .Type = "compliance"}}).Where(Function(t) If(t.reminder.CompletionDate < expireDate, False)).OrderByDescending(Function(c) c.c.DueDate).Select(Function(r) r.reminder).ToList
+        Dim familyCurrentAndOverdueCompliance As List(Of NormalizedReminder) = MyBase.Entities.FamilyCompliances.Include("Specialist").Where(Function(e) If(e.SpecialistID = specialistUser.Specialist.ID, False)).Select(Function(c) New With {.c = c, .reminder = New NormalizedReminder With {.ID = c.ID, .FamilyID = c.FamilyID, .Family = c.Family, .Specialist = c.Specialist, .DueDate = c.DueDate, .CompletionDate = c.FamilyComplianceTasks.Select(Function(ct) ct.CompletionDate).Max, .Type = "compliance"}}).Where(Function(t) t.reminder.CompletionDate Is Nothing AndAlso t.c.DueDate < expireDate).OrderByDescending(Function(c) c.c.DueDate).Select(Function(r) r.reminder).ToList
         For Each fc In familyCurrentAndOverdueCompliance
             fc.Compliances = Me.FamilyComplianceTaskRepository.List(fc.ID)
         Next
@@ -103,7 +103,7 @@ Public Class FamilyComplianceRepository
 
     Public Function NormalizedListForAllFamilies(ByVal Range As Integer) As List(Of NormalizedReminder)
         Dim entities As IQueryable(Of FamilyCompliance) = (From e In MyBase.Entities.FamilyCompliances.Include("Specialist") Select e)
-        Dim familyCompliance As List(Of NormalizedReminder) = (From c In entities Select New With {.c = c, .reminder = New NormalizedReminder With {.ID = c.ID, .FamilyID = c.FamilyID, .Family = c.Family, .Specialist = c.Specialist, .DueDate = c.DueDate, .CompletionDate = c.FamilyComplianceTasks.Select(Function(ct) ct.CompletionDate).Max, .Type = "compliance"}}).OrderByDescending(Function(c) c.c.DueDate).Select(Function(r) r.reminder).ToList.GetRange(0, Range)
+        Dim familyCompliance As List(Of NormalizedReminder) = (From c In entities Select New With {.c = c, .reminder = New NormalizedReminder With {.ID = c.ID, .FamilyID = c.FamilyID, .Family = c.Family, .Specialist = c.Specialist, .DueDate = c.DueDate, .CompletionDate = c.FamilyComplianceTasks.Select(Function(ct) ct.CompletionDate).Max, .Type = "compliance"}}).OrderByDescending(Function(c) c.c.DueDate).Select(Function(r) r.reminder).ToList.Take(Range).ToList
         For Each fc In familyCompliance
             fc.Compliances = Me.FamilyComplianceTaskRepository.List(fc.ID)
         Next
