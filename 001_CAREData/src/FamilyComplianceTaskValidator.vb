@@ -23,10 +23,11 @@ Public Class FamilyComplianceTaskValidator
     End Sub
 
     ''' <summary>
-    ''' IsValid is set to True only in the constructor. After one failure, every later call on this
-    ''' validator returns False.
+    ''' IsValid is set to True at the start of each call, so each result reflects only the
+    ''' record passed to that call.
     ''' </summary>
     Public Function Validate(ByRef eligibilityToValidate As FamilyComplianceTask) As Boolean Implements ICustomEntityValidator(Of FamilyComplianceTask).Validate
+        IsValid = True
         entityRecord = eligibilityToValidate
         For Each validator In Validations
             If Not validator.Validate(entityRecord) Then
