@@ -42,7 +42,7 @@ Public Class FamilyDivisionHistoryRepository
                      Select e).FirstOrDefault
 
         Else
-            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(FamilyDivisionHistorySecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -55,7 +55,7 @@ Public Class FamilyDivisionHistoryRepository
                      Select e
                      Order By e.TransferDate Descending).ToList
         Else
-            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(FamilyDivisionHistorySecurityValidations.ErrorSummary)
         End If
     End Function
 
