@@ -243,6 +243,7 @@ Public Class FamilyDocumentRepository
         Me.Entities.DeleteObject(record)
         Me.SaveChanges()
 
+        Return True
     End Function
 
     Public Overrides Function Find(id As Integer) As FamilyDocument
