@@ -17,8 +17,8 @@ Public Class FamilyDocumentValidator
 
 #Region "Constructors"
     Public Sub New(ByRef repository As FamilyDocumentRepository)
-        ' IsValid starts True here and Validate only ever sets it False, so after one failed
-        ' record the same instance keeps returning False.
+        ' IsValid starts True here and Validate resets it to True before each run, so each
+        ' record is judged on its own.
         Me.IsValid = True
         Me.Validations = New List(Of ValidationBase)
         Me.repository = repository
@@ -66,6 +66,7 @@ Public Class FamilyDocumentValidator
 #Region "Public methods"
     Public Function Validate(ByRef documentToValidate As FamilyDocument) As Boolean Implements ICustomEntityValidator(Of FamilyDocument).Validate
         Me.FamilyDocument = documentToValidate
+        Me.IsValid = True
 
         ' Every validation runs, with no early exit, so each failing rule records its own state.
         For Each valid In Me.Validations
