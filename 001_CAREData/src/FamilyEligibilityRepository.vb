@@ -30,7 +30,7 @@ Public Class FamilyEligibilityRepository
         If FamilyEligibilitySecurityValidations.HasViewRights(CannotViewMessage) Then
             Return (From e In Entities.FamilyEligibilities.Include("Eligibility") Where e.ID = id Select e).FirstOrDefault
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(FamilyEligibilitySecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -43,11 +43,9 @@ Public Class FamilyEligibilityRepository
             _FamilyEligibilities = (From e In Entities.FamilyEligibilities.Include("Eligibility")
                                     Where e.Family.ID = familyID
                                     Select e
-                                    Order By e.StopDate.HasValue Descending
-                                    Order By e.StartDate Descending
-                                    Order By e.EligibilityID).ToList
+                                    Order By e.StopDate.HasValue Descending, e.StartDate Descending, e.EligibilityID).ToList
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(FamilyEligibilitySecurityValidations.ErrorSummary)
         End If
         Return _FamilyEligibilities
 
@@ -62,9 +60,7 @@ Public Class FamilyEligibilityRepository
             Return (From e In Entities.FamilyEligibilities.Include("Eligibility")
                     Where e.Family.ID = familyID And (e.StartDate <= Date.Today Or e.StartDate = Nothing) And (e.StopDate >= Date.Today Or e.StopDate = Nothing)
                     Select e
-                    Order By e.StopDate.HasValue Descending
-                    Order By e.StartDate Descending
-                    Order By e.EligibilityID).ToList
+                    Order By e.StopDate.HasValue Descending, e.StartDate Descending, e.EligibilityID).ToList
         End If
         Return New List(Of FamilyEligibility)
     End Function
@@ -110,7 +106,7 @@ Public Class FamilyEligibilityRepository
                 Throw New ModelValidationException("You do not have permission to add data for families outside of your division.")
             End If
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(FamilyEligibilitySecurityValidations.ErrorSummary)
         End If
 
 
@@ -133,9 +129,10 @@ Public Class FamilyEligibilityRepository
         If FamilyEligibilitySecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
             If divisionAllowed Then
 
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID) = True Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID) = True Then
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidationException("You do not have permission to delete data for this family.")
                 End If
@@ -144,7 +141,7 @@ Public Class FamilyEligibilityRepository
 
             End If
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(FamilyEligibilitySecurityValidations.ErrorSummary)
         End If
 
     End Function
