@@ -22,8 +22,8 @@ Public Class FamilyEligibilityValidator
     Public Function Validate(ByRef eligibilityToValidate As FamilyEligibility) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyEligibility).Validate
         Me.FamilyEligibliity = eligibilityToValidate
         ' Every validator runs even after one fails, so each records its own result. IsValid is
-        ' set True only in the constructor and only ever set False here, so after one failed call
-        ' this instance keeps returning False.
+        ' reset to True at the start of each call, so the result reflects only this record.
+        IsValid = True
         For Each validator As ModelValidation.ValidationBase In Validations
             If Not validator.Validate(FamilyEligibliity) Then
                 IsValid = False
