@@ -47,8 +47,8 @@ Public Class FamilyEmploymentContactsRepository
 
     Public Overrides Function Create(ByVal record As FamilyEmploymentContact) As FamilyEmploymentContact
         Dim returnRecord As New FamilyEmploymentContact
-        ' Adding is gated by the edit-rights check, reported with the add message.
-        If SecurityValidations.HasEditRights(CannotAddMessage, 0) Then
+        ' Adding is gated by the add-rights check, reported with the add message.
+        If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             returnRecord = Create(record, True)
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
