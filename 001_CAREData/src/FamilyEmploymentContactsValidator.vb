@@ -18,8 +18,9 @@ Implements ICustomEntityValidator(Of FamilyEmploymentContact)
 
     Public Function Validate(ByRef entityToValidate As FamilyEmploymentContact) As Boolean Implements ICustomEntityValidator(Of FamilyEmploymentContact).Validate
         entityRecord = entityToValidate
+        IsValid = True
 
-        ' Every validation runs even after one fails. IsValid only ever turns False here.
+        ' Every validation runs even after one fails. Inside the loop IsValid only ever turns False.
         For Each validator In Validations
             If Not validator.Validate(entityRecord) Then IsValid = False
         Next
