@@ -505,7 +505,9 @@ Public Class FamilyEmploymentRepository
 
         Entities.SaveChanges()
 
-        Return FamilyEmploymentSchedDetailDay(EmploymentScheduleDay.ID)
+        Return (From fc In Entities.FamilyEmploymentScheduleDetailDays
+                Where fc.ID = EmploymentScheduleDay.ID
+                Select fc).FirstOrDefault
     End Function
 
 
@@ -559,7 +561,9 @@ Public Class FamilyEmploymentRepository
 
         Entities.SaveChanges()
 
-        Return TempFamilyEmploymentSchedDetailDay(EmploymentScheduleDay.ID)
+        Return (From fc In Entities.FamilyEmploymentScheduleDetailDaysTemp
+                Where fc.ID = EmploymentScheduleDay.ID
+                Select fc).FirstOrDefault
     End Function
 
     ''' <summary>
