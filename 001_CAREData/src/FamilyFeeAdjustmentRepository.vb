@@ -309,8 +309,8 @@ Public Class FamilyFeeAdjustmentRepository
         ' An empty, zero or negative familyID fails this test, so an empty string is returned.
         If familyID > 0 Then
             ' The name is built as first name, a space, then last name.
-            Return (From f In Entities.Families
-                    Where f.ID = familyID).Select(Function(f) f.PrimaryFirstName & " " & f.PrimaryLastName).FirstOrDefault.ToString
+            Return If((From f In Entities.Families
+                    Where f.ID = familyID).Select(Function(f) f.PrimaryFirstName & " " & f.PrimaryLastName).FirstOrDefault, "")
 
         Else
             Return ""
