@@ -22,6 +22,7 @@ Public Class FamilyFeeDescriptionValidator
 
     Public Function Validate(ByRef recordToValidate As FamilyFeeDescription) As Boolean Implements ICustomEntityValidator(Of FamilyFeeDescription).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every rule runs, and a single failure makes the result False.
         For Each thisValidation In Me.Validations
