@@ -77,14 +77,15 @@ Public Class FamilyFeeEntryRepository
     ''' <param name="familyFeeEntry">a family fee entry object to be deleted</param>
     ''' <returns>true if record was deleted, otherwise false</returns>
     Public Overrides Function Delete(ByVal familyFeeEntry As FamilyFeeEntry) As Boolean
-        SetFamilyDivisionID(familyFeeEntry.FamilyID)
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
+            ' The record is reloaded by ID so that the tracked instance from this
+            ' context is the one marked for deletion, not the detached object passed
+            ' in, and its own family is the one checked below.
+            Dim ffe = Find(familyFeeEntry.ID)
+            If ffe Is Nothing Then Return False
+            SetFamilyDivisionID(ffe.FamilyID)
             If SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Delete") Then
                 If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID) Then
-                    ' The record is reloaded by ID so that the tracked instance from this
-                    ' context is the one marked for deletion, not the detached object passed
-                    ' in.
-                    Dim ffe = Find(familyFeeEntry.ID)
                     Entities.DeleteObject(ffe)
                     ' SaveChanges returns the number of rows written. Any non-zero count
                     ' converts to True, and zero converts to False.
