@@ -44,8 +44,8 @@ Public Class FamilyFeeHistoryRepository
   Public Overrides Function Delete(familyFeeHistory As FamilyFeeHistoryItem) As Boolean
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
 
-            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, familyFeeHistory.FamilyID) = True Then
-                Dim _FamilyFeeHistory = Find(familyFeeHistory.ID)
+            Dim _FamilyFeeHistory = Find(familyFeeHistory.ID)
+            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, _FamilyFeeHistory.FamilyID) = True Then
                 Entities.DeleteObject(_FamilyFeeHistory)
                 Return Entities.SaveChanges()
             Else
@@ -284,10 +284,9 @@ Public Class FamilyFeeHistoryRepository
   Public Function FamilyName(familyID As Nullable(Of Integer)) As String
 
     If (If(familyID IsNot Nothing, (familyID > 0), False)) Then
-      Return Entities.Families.Where(Function(f) f.ID = familyID).
+      Return If(Entities.Families.Where(Function(f) f.ID = familyID).
                           Select(Function(f) f.PrimaryFirstName & " " & f.PrimaryLastName).
-                          FirstOrDefault.
-                          ToString
+                          FirstOrDefault, "")
     Else
       Return ""
     End If
