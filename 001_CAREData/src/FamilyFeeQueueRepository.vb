@@ -59,7 +59,7 @@ Public Class FamilyFeeQueueRepository
 
             If ValidateDivision(divisionID, "Delete") Then
 
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, familyFeeQueue.FamilyID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, dbFeeQueue.FamilyID) Then
                     Entities.DeleteObject(dbFeeQueue)
                     Dim result = Entities.SaveChanges()
                     ' SaveChanges returns the number of entries written, so 0 means nothing was
@@ -365,9 +365,9 @@ Public Class FamilyFeeQueueRepository
         If familyID.HasValue AndAlso familyID > 0 Then
 
             ' With familyID known to be set, the comparison is a plain ID match; If turns a null
-            ' comparison into False. Gives "First Last", and ToString throws when no family has
+            ' comparison into False. Gives "First Last", or an empty string when no family has
             ' that ID.
-            result = Entities.Families.Where(Function(f) If(f.ID = familyID, False)).Select(Function(f) f.PrimaryFirstName & " " & f.PrimaryLastName).FirstOrDefault.ToString
+            result = If(Entities.Families.Where(Function(f) If(f.ID = familyID, False)).Select(Function(f) f.PrimaryFirstName & " " & f.PrimaryLastName).FirstOrDefault, "")
         Else
             result = ""
         End If
