@@ -95,6 +95,7 @@ Public Class FamilyFeeScheduleRepository
                 Entities.DeleteObject(familyFee)
                 SaveChanges()
             Next
+            status = True
         End If
         Return status
     End Function
