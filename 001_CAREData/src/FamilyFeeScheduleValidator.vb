@@ -25,6 +25,7 @@ Public Class FamilyFeeScheduleValidator
            Implements ModelValidation.ICustomEntityValidator(Of FamilyFeeSchedule).Validate
 
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation In Validations
             If Not validation.Validate(Me.entityRecord) Then
                 Me.IsValid = False
