@@ -23,6 +23,7 @@ Public Class FamilyIncomeCalculationDetailValidator
     Public Function Validate(ByRef incomeToValidate As FamilyIncomeCalculationDetail) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyIncomeCalculationDetail).Validate
 
         Me.FamilyIncomeCalculationDetail = incomeToValidate
+        Me.IsValid = True
 
         ' Every rule runs, because a failure does not stop the loop.
         For Each validation In Me.Validations
