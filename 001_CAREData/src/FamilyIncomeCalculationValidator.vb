@@ -23,6 +23,7 @@ Public Class FamilyIncomeCalculationValidator
     Public Function Validate(ByRef incomeToValidate As FamilyIncomeCalculation) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyIncomeCalculation).Validate
 
         Me.FamilyIncomeCalculation = incomeToValidate
+        Me.IsValid = True
 
         ' All rules run, even after one of them fails.
         For Each validation In Me.Validations
