@@ -21,6 +21,8 @@ Public Class FamilyIncomeFeeCreationValidator
 
     Public Overloads Function Validate(ByRef recordToValidate As FamilyIncomeFeeHistory) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyIncomeFeeHistory).Validate
         Me.recordToValidate = recordToValidate
+        Me.IsValid = True
+        Me.Message = ""
 
         'Loop through the validations
         For Each validation As ModelValidation.ValidationBase In Me.Validations
@@ -136,7 +138,7 @@ Public Class FamilyIncomeFeeCreationValidator
             If _8501List.Count > 0 Then
                 ' Only the latest report date matters, because any earlier report falls inside its
                 ' period.
-                Dim MaxEffectiveDate As Date = _8501List.Max(Function(x) x.EffectiveDate).Value
+                Dim MaxEffectiveDate As Date = _8501List.Max(Function(x) x.EffectiveDate).GetValueOrDefault()
                 MaxEffectiveDate = ReplaceValue(MaxEffectiveDate, Date.MinValue, Nothing)
                 ' Nothing for a Date is Date.MinValue, so a minimum placeholder never locks the
                 ' record. An income dated on the same day as the latest report is locked, since
