@@ -40,6 +40,7 @@ Partial Public Class FamilyIncomeFeeHistoryRepository
             ' Only FamilyID is taken from this row; every field copied below comes from the detail
             ' procedure.
             Dim rec = Entities.FamilyIncomeFeeHistories.Include("Family").FirstOrDefault(Function(e) e.ID = id)
+            If rec Is Nothing Then Return Nothing
             Dim resultList = Entities.FamilyIncomeFeeHistory_Detail(rec.FamilyID, Nothing, id)
             Dim feeHistRec As FamilyIncomeFeeHistoryItem = resultList.FirstOrDefault()
 
@@ -420,7 +421,7 @@ Partial Public Class FamilyIncomeFeeHistoryRepository
         prams(1) = New SqlClient.SqlParameter("@criFoodProgramCertDate", FoodProgramCertDate)
         prams(2) = New SqlClient.SqlParameter("@criFoodProgramSize", ProgramSize)
         prams(3) = New SqlClient.SqlParameter("@criFoodProgramIncomeTotal", FoodIncomeTotal)
-        prams(4) = New SqlClient.SqlParameter("@criTemp", True)
+        prams(4) = New SqlClient.SqlParameter("@criTemp", temp)
         prams(5) = New SqlClient.SqlParameter("@criWaiveFoodProgramEligibility", WaiveFoodProgramEligibility)
 
         Dim result = DatabaseUtilities.ExecuteProcedureReturnField("sfrmFamilyIncomeFee_FoodProgramEligibility", "Eligibility", prams)
