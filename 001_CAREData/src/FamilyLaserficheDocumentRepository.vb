@@ -226,6 +226,7 @@ Public Class FamilyLaserficheDocumentRepository
                 If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, record.FamilyID) Then
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidationException("You do not have permission to delete data for this family.")
                 End If
