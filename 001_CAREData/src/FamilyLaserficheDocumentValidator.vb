@@ -32,6 +32,7 @@ Public Class FamilyLaserficheDocumentValidator
     Public Overloads Function Validate(ByRef documentToValidate As FamilyDocument) As Boolean Implements ICustomEntityValidator(Of FamilyDocument).Validate
 
         Me.FamilyDocument = documentToValidate
+        Me.IsValid = True
 
         ' Every validation runs even after a failure, so all field errors are gathered in one
         ' pass.
