@@ -38,7 +38,7 @@ Public Class FamilyLockBy8501Validator
                 ' Each call returns one row. When that row is invalid, its ErrorMessage is placed
                 ' after "locked as of", with the midnight time text removed.
                 IsVldStartDate = repository.Entities.Schedule_ValidateFamilyLock(record.ID, CurrentChild.FamilyID, record.StartDate, record.StopDate, "StartDate").FirstOrDefault
-                IsVldStopDate = repository.Entities.Schedule_ValidateFamilyLock(record.ID, CurrentChild.FamilyID, record.StartDate, record.StopDate, "StartDate").FirstOrDefault
+                IsVldStopDate = repository.Entities.Schedule_ValidateFamilyLock(record.ID, CurrentChild.FamilyID, record.StartDate, record.StopDate, "StopDate").FirstOrDefault
                 If IsVldStartDate.IsValid = False Then
                     result = False
                     Message = "This family's information has been locked as of " & IsVldStartDate.ErrorMessage.ToString.Replace("12:00:00 AM", "") & ". If you need to edit this information, please contact a system administrator to unlock the family's record."
