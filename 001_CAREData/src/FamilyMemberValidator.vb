@@ -21,6 +21,7 @@ Public Class FamilyMemberValidator
     Public Function Validate(ByRef recordToValidate As FamilyMember) As Boolean Implements ICustomEntityValidator(Of FamilyMember).Validate
 
         entityRecord = recordToValidate
+        IsValid = True
 
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
