@@ -18,6 +18,7 @@ Public Class FamilyNOACategoryValidator
 #Region "Public Methods"
     Public Overloads Function Validate(ByRef recordToValidate As FamilyNOACategory) As Boolean Implements ICustomEntityValidator(Of FamilyNOACategory).Validate
         entityRecord = recordToValidate
+        IsValid = True
         Dim Result As Boolean
 
         ' Every rule runs even after one fails; any single failure makes the result False.
