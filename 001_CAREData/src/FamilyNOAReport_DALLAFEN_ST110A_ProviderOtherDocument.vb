@@ -66,6 +66,7 @@ Public Class FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocumentValidator
 
     Public Function Validate(ByRef recordToValidate As FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument) As Boolean Implements ICustomEntityValidator(Of FamilyNOAReport_DALLAFEN_ST110A_ProviderOtherDocument).Validate
         entityRecord = recordToValidate
+        IsValid = True
         ' Every validation runs, even after one fails. The result is False if any of them fails.
         For Each v In Validations
             If Not v.Validate(entityRecord) Then IsValid = False
