@@ -95,8 +95,8 @@ Public Class FamilyNOARepository
             ' for SaveChanges. If SaveChanges then fails, the audit call has already run. The
             ' audit gets the ID from the argument, while the delete uses the entity re-read by
             ' Find.
-            Entities.FamilyNOADelete_Audit(familyNOA.ID, UserID)
             Entities.DeleteObject(objectToDelete)
+            Entities.FamilyNOADelete_Audit(familyNOA.ID, UserID)
             Entities.CommandTimeout = 5600
             ' SaveChanges returns the number of affected rows, which becomes a Boolean: any
             ' nonzero count gives True and zero gives False.
@@ -217,10 +217,7 @@ Public Class FamilyNOARepository
         If ds.Tables(0).Rows.Count > 0 Then
             For Each row As DataRow In ds.Tables(0).Rows
                 Dim r() As Object = row.ItemArray
-                For i = 0 To r.Length - 1 Step 1
-                    Dim code As Object = r(i)
-                    children.Add(New Child With {.FirstName = code(1), .LastName = code(0)})
-                Next
+                children.Add(New Child With {.FirstName = r(1), .LastName = r(0)})
             Next
         End If
         Return children.ToList
