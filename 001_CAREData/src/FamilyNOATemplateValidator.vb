@@ -26,6 +26,7 @@ Public Class FamilyNOATemplateValidator
 
     Public Function Validate(ByRef recordToValidate As FamilyNOATemplate) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyNOATemplate).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' All four rules run on each call, so every failing rule is recorded, not only the first.
         For Each validation In Validations
