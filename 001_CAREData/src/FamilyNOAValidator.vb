@@ -33,6 +33,7 @@ Public Class FamilyNOAValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As FamilyNOA) As Boolean Implements ICustomEntityValidator(Of FamilyNOA).Validate
         record = recordToValidate
+        IsValid = True
         For Each validation In Validations
             If Not validation.Validate(record) Then
                 IsValid = False
