@@ -19,6 +19,7 @@ Public Class FamilyNOA_DALLAFEN_TALREVAN_ST109Validator
 
     Public Function Validate(ByRef recordToValidate As FamilyNOA_DALLAFEN_TALREVAN_ST109) As Boolean Implements ICustomEntityValidator(Of FamilyNOA_DALLAFEN_TALREVAN_ST109).Validate
         Me.record = recordToValidate
+        Me.IsValid = True
 
         ' The loop runs every rule even after one fails, so all rules are checked in a single
         ' pass.
