@@ -45,9 +45,9 @@ Public Class FamilyNeedStatusRepository
             mylist = Entities.FamilyNeedStatuses.Include("NeedStatus").Include("Family").Include("FamilyMember") _
                 .Where(Function(e) e.Family.ID = id).Select(Function(e) e) _
                 .OrderByDescending(Function(e) e.StatusStopDate.HasValue) _
-                .OrderByDescending(Function(e) e.StatusStartDate) _
-                .OrderBy(Function(e) e.FamilyMemberID) _
-                .OrderBy(Function(e) e.NeedStatusID).ToList
+                .ThenByDescending(Function(e) e.StatusStartDate) _
+                .ThenBy(Function(e) e.FamilyMemberID) _
+                .ThenBy(Function(e) e.NeedStatusID).ToList
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -153,6 +153,7 @@ Public Class FamilyNeedStatusRepository
                 If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", , Record.FamilyID) Then
                     Entities.DeleteObject(Record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for this family.")
                 End If
