@@ -23,6 +23,7 @@ Public Class FamilyNeedStatusValidator
 
     Public Function Validate(ByRef needstatusToValidate As FamilyNeedStatus) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyNeedStatus).Validate
         Me.FamilyNeedStatus = needstatusToValidate
+        IsValid = True
         ' Every validation runs, even after a failure, so all error messages are collected in one
         ' pass.
         For Each myitem In Validations
