@@ -47,6 +47,10 @@ Public Class FamilyPaymentPlanQueueRepository : Inherits EntityListRepository(Of
     End Function
 
     Public Function CustomizedList(ByVal familyID As Integer) As List(Of FamilyPaymentPlanItem)
+        If Not SecurityValidations.HasViewRights(CannotViewMessage) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
+
         Return (From e In Entities.Family_lstPaymentPlan(familyID, 0) Order By e.EffectiveDate Descending).ToList
     End Function
 
