@@ -111,10 +111,10 @@ Public Class FamilyReminderRepository
         Me.Rights = SecurityRepository.FindObjectRights(ObjectName)
         SecurityValidations = New CAREData.ModelValidation.SecurityValidator(CAREDataRepository, ObjectName, Me.Rights)
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
-            If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(FamilyReminder.FamilyID), "Delete") Then
+            Dim myFamilyReminder As FamilyReminder = Find(FamilyReminder.ID)
+            If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(myFamilyReminder.FamilyID), "Delete") Then
                 'check user data restrictions for delete
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete",, FamilyReminder.FamilyID) Then
-                    Dim myFamilyReminder As FamilyReminder = Find(FamilyReminder.ID)
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete",, myFamilyReminder.FamilyID) Then
                     Entities.DeleteObject(myFamilyReminder)
                     SaveChanges()
                     Return True
@@ -266,13 +266,13 @@ Public Class FamilyReminderRepository
             'ensure the division restrictions are properly set
             If familyDivisionID <> 0 Then
                 'ensure the user has rights to complete each form for this family
-                Rights.CanView = Rights.CanView And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "View") And
+                right.Value.CanView = right.Value.CanView And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "View") And
                     SecurityValidations.CheckUserDataRestrictionRights(UserID, "View",, UserFamilyID)
-                Rights.CanAdd = Rights.CanAdd And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Add") And
+                right.Value.CanAdd = right.Value.CanAdd And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Add") And
                     SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add",, UserFamilyID)
-                Rights.CanEdit = Rights.CanEdit And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Edit") And
+                right.Value.CanEdit = right.Value.CanEdit And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Edit") And
                     SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit",, UserFamilyID)
-                Rights.CanDelete = Rights.CanDelete And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Delete") And
+                right.Value.CanDelete = right.Value.CanDelete And SecurityValidations.CheckDivisionRights(UserID, familyDivisionID, "Delete") And
                     SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete",, UserFamilyID)
             End If
         Next
