@@ -11,7 +11,7 @@ Partial Public Class FamilyRepository
                                Select c.ID, [Date] = c.DueDate, Specialist = c.Specialist.FirstName & " " & c.Specialist.LastName, Memo = "", [Type] = "Compliance")
         Dim reminders = (From r In Entities.FamilyReviewDates Where r.FamilyID = FamilyID
                             Select r.ID, [Date] = r.ReviewDate, Specialist = r.Specialist.FirstName & " " & r.Specialist.LastName, Memo = r.ReviewMemo, [Type] = "Reminder")
-        Return compliances.Union(reminders)
+        Return compliances.Union(reminders).AsEnumerable().Cast(Of T)().ToList()
     End Function
 
 #End Region
@@ -136,11 +136,11 @@ Partial Public Class FamilyRepository
                     If familyDocumentValidator.Validate(familyDocument) Then
                         family.FamilyDocuments.Add(familyDocument)
                         If familyDocument.GetType().GetProperty("EntryUserID") IsNot Nothing Then
-                            familyDocument.UpdateUserID = UserID
+                            familyDocument.GetType().GetProperty("EntryUserID").SetValue(familyDocument, UserID, Nothing)
                         End If
 
                         If familyDocument.GetType().GetProperty("EntryDate") IsNot Nothing Then
-                            familyDocument.UpdateDate = DateTime.Now
+                            familyDocument.GetType().GetProperty("EntryDate").SetValue(familyDocument, DateTime.Now, Nothing)
                         End If
                         Me.SaveChanges()
                         Dim Note As New FamilyCaseNote With {.FamilyID = familyDocument.FamilyID, .NotesDate = familyDocument.Date, .Notes = "Uploaded Document: " & familyDocument.Description, .EntryDate = Today(), .EntryUserID = UserID}
