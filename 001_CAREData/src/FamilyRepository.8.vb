@@ -41,7 +41,7 @@ Partial Public Class FamilyRepository
         ' is skipped.
         Dim reminderDateLowerThanCertStart As Integer
         If familyRecord IsNot Nothing Then
-            If familyRecord.CertStartDate.HasValue AndAlso familyRecord.CertStartDate <> Nothing Then
+            If familyRecord.CertStartDate.HasValue AndAlso familyRecord.CertStartDate IsNot Nothing Then
                 reminderDateLowerThanCertStart = _
                     FamilyReminderRepository.RequireReminder(familyId, familyRecord.CertStartDate.Value)
             End If
@@ -140,13 +140,14 @@ Public Class CalWorksValidator
 
     Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ICustomEntityValidator(Of Family).Validate
         Family = familyToValidate
+        IsValid = True
 
         ' Every validation runs even after one fails, so all failing rules are checked in one
         ' pass.
         For Each validation As ValidationBase In Validations
             If validation.Validate(Family) = False Then
-                ' IsValid is set to True only in the constructor, so one failed Validate call
-                ' leaves it False for later calls on the same instance.
+                ' IsValid is set to True at the start of each Validate call, so one failed call
+                ' does not affect later calls on the same instance.
                 IsValid = False
             End If
         Next
