@@ -44,7 +44,7 @@ Partial Public Class FamilyRepository
     Private Sub Compile_ListFamilyNOAs()
         If _ListFamilyNOAs_Compiled Is Nothing Then
             _ListFamilyNOAs_Compiled = CompiledQuery.Compile(Of CAREEntities, Integer, IQueryable(Of FamilyNOA))(
-                Function(ctx As CAREEntities, FamilyID As Integer) ctx.FamilyNOAs.Include("Family").Include("FamilyNOAType").Where(Function(fn) fn.FamilyID = FamilyID).OrderByDescending(Function(n) n.EffectiveDate).OrderByDescending(Function(e) e.ID))
+                Function(ctx As CAREEntities, FamilyID As Integer) ctx.FamilyNOAs.Include("Family").Include("FamilyNOAType").Where(Function(fn) fn.FamilyID = FamilyID).OrderByDescending(Function(n) n.EffectiveDate).ThenByDescending(Function(e) e.ID))
         End If
     End Sub
 
@@ -196,6 +196,7 @@ Partial Public Class FamilyRepository
                         End If
                         Entities.DeleteObject(family)
                         SaveChanges()
+                        Return True
                     Else
                         Throw New ModelValidationException(familyDeleteionValidator.Message)
                     End If
@@ -297,7 +298,7 @@ Partial Public Class FamilyRepository
                 Throw New ModelValidationException("You do not have permission to edit data for families outside of your division.")
             End If
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(CalWORKsSecurityValidations.ErrorSummary)
         End If
     End Function
 
