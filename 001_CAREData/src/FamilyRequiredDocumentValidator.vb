@@ -21,6 +21,7 @@ Public Class FamilyRequiredDocumentValidator
 
     Public Function Validate(ByRef recordToValidate As FamilyRequiredDocument) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyRequiredDocument).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every rule runs even after one fails, so any single failure makes the result False.
         For Each validation In Validations
