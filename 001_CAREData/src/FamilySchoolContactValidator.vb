@@ -22,6 +22,7 @@ Public Class FamilySchoolContactValidator
     End Sub
     Public Function Validate(ByRef eligibilityToValidate As FamilySchoolContact) As Boolean Implements ICustomEntityValidator(Of FamilySchoolContact).Validate
         entityRecord = eligibilityToValidate
+        IsValid = True
         For Each validation As ValidationBase In Validations
             If validation.Validate(entityRecord) = False Then
                 IsValid = False
