@@ -583,7 +583,9 @@ Public Class FamilySchoolRepository
             familySchool.FamilySchoolScheduleDetailDays.Add(SchoolScheduleDay)
             Entities.SaveChanges()
 
-            Return Me.FamilySchoolSchedDetailDay(SchoolScheduleDay.ID)
+            Return (From fc In Entities.FamilySchoolScheduleDetailDays
+                    Where fc.ID = SchoolScheduleDay.ID
+                    Select fc).FirstOrDefault
         Else
             Return New FamilySchoolScheduleDetailDay
         End If
@@ -658,7 +660,9 @@ Public Class FamilySchoolRepository
             familySchool.FamilySchoolScheduleDetailDaysTemp.Add(SchoolScheduleDay)
             Entities.SaveChanges()
 
-            Return Me.TempFamilySchoolSchedDetailDay(SchoolScheduleDay.ID)
+            Return (From fc In Entities.FamilySchoolScheduleDetailDaysTemp
+                    Where fc.ID = SchoolScheduleDay.ID
+                    Select fc).FirstOrDefault
         Else
             Return New FamilySchoolScheduleDetailDayTemp
         End If
@@ -805,9 +809,9 @@ Public Class FamilySchoolRepository
 
         Dim Utilities = New DatabaseUtilities(Entities.Connection)
 
-        Dim sqlParams(0) As SqlParameter
+        Dim sqlParams(1) As SqlParameter
         sqlParams(0) = New SqlParameter("@criFamilySchoolScheduleID", FamilySchoolScheduleID)
-        sqlParams(0) = New SqlParameter("@criTemp", Temp)
+        sqlParams(1) = New SqlParameter("@criTemp", Temp)
 
         result = Utilities.ExecuteProcedureReturnField("sfrmFamilySchoolSchedule_subDetail", sqlParams)
 
