@@ -49,6 +49,8 @@ Public Class FamilySchoolScheduleValidator
         ' The rule reads ScheduleEffectiveDate from the record, so it is set from the
         ' constructor's date before the rules run.
         Me.recordToValidate.ScheduleEffectiveDate = EffectiveDate
+        IsValid = True
+        Message = ""
 
         For Each v In Validations
             If v.Validate(Me.recordToValidate) = False Then
