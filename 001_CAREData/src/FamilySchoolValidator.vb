@@ -27,6 +27,7 @@ Public Class FamilySchoolValidator
 
     Public Function Validate(ByRef schoolToValidate As FamilySchool) As Boolean Implements ICustomEntityValidator(Of FamilySchool).Validate
         FamilySchool = schoolToValidate
+        IsValid = True
         ' Every rule runs even after one fails, so one call evaluates all rules; any failure
         ' leaves IsValid False.
         For Each v In Validations
