@@ -44,7 +44,7 @@ Public Class FamilySecurityRepository
 				SaveChanges()
 				' The result is reloaded through Find, which needs view rights. Without them this
 				' throws after the record is already saved.
-				newrecord = Find(obj.ID)
+				newrecord = FindByUser(record.FamilyID, record.UserID)
 			Else
 				Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
 			End If
@@ -71,7 +71,7 @@ Public Class FamilySecurityRepository
 		If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
 			' id is compared with FamilyID.
 			result = (From e In Entities.FamilySecurities.Include("Family")
-					  Where e.FamilyID = id And e.UserID
+					  Where e.FamilyID = id And e.UserID = UserID
 					  Select e).FirstOrDefault
 		Else
 			Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
@@ -142,7 +142,7 @@ Public Class FamilySecurityRepository
 					obj.UpdateDate = DateTime.Now()
 				End If
 				SaveChanges()
-				newrecord = Find(obj.ID)
+				newrecord = FindByUser(record.FamilyID, record.UserID)
 			Else
 				Throw New ModelValidation.ModelValidationException("You do not have permission to edit data for families outside of your division.")
 			End If
