@@ -71,7 +71,7 @@ Public Class FamilyServiceNeedContactsRepository : Inherits EntityListRepository
 
             Return record
         Catch ex As Exception
-            Return record
+            Throw
         End Try
     End Function
 
@@ -84,11 +84,11 @@ Public Class FamilyServiceNeedContactsRepository : Inherits EntityListRepository
 
             SaveChanges()
 
-            Dim ID = newRecord.ID
+            Dim ID As Integer = newRecord.ID
 
             Return (From e In Entities.FamilyServiceNeedContacts Where e.ID = ID).FirstOrDefault
         Catch ex As Exception
-            Return New FamilyServiceNeedContact
+            Throw
         End Try
     End Function
 End Class
