@@ -14,6 +14,7 @@ Public Class FamilyServiceNeedContactsValidator : Inherits ValidatorBase : Imple
     End Sub
     Public Function Validate(ByRef entityToValidate As FamilyServiceNeedContact) As Boolean Implements ICustomEntityValidator(Of FamilyServiceNeedContact).Validate
         entityRecord = entityToValidate
+        IsValid = True
 
         Dim enumerator = Validations.GetEnumerator
 
