@@ -182,6 +182,7 @@ Public Class FamilyServiceNeedRepository
                 If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, record.FamilyID) Then
                     Entities.DeleteObject(record)
                     SaveChanges()
+                    Return True
                 Else
                     Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for this family.")
                 End If
