@@ -82,13 +82,16 @@ Public Class FamilyServiceNeedScheduleRepository
     End Function
 
     Public Function UpdateDetail(ByVal record As FamilyServiceNeedScheduleDetail) As FamilyServiceNeedScheduleDetail
+        If Not SecurityValidations.HasEditRights(CannotEditMessage) Then
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
         Dim entry As New Object
         Try
             Entities.SaveChanges()
             Return record
         Catch ex As Exception
 
-            Return record
+            Throw
         End Try
     End Function
 
@@ -99,11 +102,11 @@ Public Class FamilyServiceNeedScheduleRepository
             Entities.AddToFamilyServiceNeedScheduleDetails(entry)
             SaveChanges()
 
-            Dim id = entry.ID
+            Dim id As Integer = entry.ID
             Return (From e In Entities.FamilyServiceNeedScheduleDetails
                    Where e.ID = id).FirstOrDefault()
         Catch ex As Exception
-            Return New FamilyServiceNeedScheduleDetail
+            Throw
         End Try
     End Function
 
