@@ -67,7 +67,7 @@ Public Class FamilyServiceNeedValidator
 				Dim q8501 = repository.CAREDataRepository._8501QueueRepository.List(FamilyServiceNeed.FamilyID)
 				' If the family has no queue entries, nothing is locked and the check passes.
 				If q8501.Count > 0 Then
-					Effective8501Date = q8501.Max(Function(e) e.EffectiveDate).Value
+					Effective8501Date = q8501.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
 					Effective8501Date = Utilities.ReplaceValue(Effective8501Date, Date.MinValue, Nothing)
 					' An existing record is checked against its stored date as well. A record that
 					' is already in the locked period therefore stays locked, even when the new
