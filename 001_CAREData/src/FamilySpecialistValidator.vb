@@ -17,6 +17,7 @@ Public Class FamilySpecialistValidator
 
     Public Function Validate(ByRef specialistToValidate As FamilySpecialist) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilySpecialist).Validate
         Me.FamilySpecialist = specialistToValidate
+        Me.IsValid = True
         For Each Validation As ModelValidation.ValidationBase In Me.Validations
             If Not Validation.Validate(Me.FamilySpecialist) Then
                 Me.IsValid = False
