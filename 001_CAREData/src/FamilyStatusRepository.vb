@@ -91,6 +91,7 @@ Public Class FamilyStatusValidator
 
     Public Function Validate(ByRef recordToValidate As FamilyStatus) As Boolean Implements ICustomEntityValidator(Of FamilyStatus).Validate
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then Me.IsValid = False
         Next
