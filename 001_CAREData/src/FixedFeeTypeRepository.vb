@@ -91,6 +91,7 @@ Public Class FixedFeeTypeValidator
 
     Public Function Validate(ByRef recordToValidate As FixedFeeType) As Boolean Implements ICustomEntityValidator(Of FixedFeeType).Validate
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then Me.IsValid = False
         Next
