@@ -67,6 +67,7 @@ Public Class FixedPaymentEntryRepository
                     ' The entity is reloaded through Find, so deleting also requires view rights.
                     ' Without them Find throws CannotViewException.
                     Dim deletefixedPaymentResult = Find(fixedPaymentResult.ID)
+                    If deletefixedPaymentResult Is Nothing Then Return False
                     Entities.DeleteObject(deletefixedPaymentResult)
                     ' True only when at least one row was written.
                     Return Entities.SaveChanges <> 0
@@ -140,7 +141,7 @@ Public Class FixedPaymentEntryRepository
 		UserFamilyID = (From e As Child In Entities.Children Where e.ID = childID Select e.FamilyID).FirstOrDefault
 
 		If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "Edit", 0, UserFamilyID) Then
-			If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "Edit", 1, providerID.Value) Then
+			If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "Edit", 1, providerID.GetValueOrDefault()) Then
 				' Calculating needs edit rights, not add rights, after both data-restriction
 				' checks.
 				If SecurityValidations.HasEditRights("You do not have permission to calculate provider payments.", 0) Then
@@ -213,7 +214,7 @@ Public Class FixedPaymentEntryRepository
         UserFamilyID = (From e As Child In Entities.Children Where e.ID = ChildID Select e.FamilyID).FirstOrDefault
 
         If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 0, UserFamilyID) Then
-            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, ProviderID.Value) Then
+            If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", 1, ProviderID.GetValueOrDefault()) Then
                 ' Execute stored procedure sfrmFixedPaymentEntry_ClearPayments
                 Dim ProcedureParams(3) As SqlParameter
                 ' A missing provider or child is sent as 0, as in Calculate.
