@@ -39,6 +39,7 @@ Public Class FoodProgramApplicationReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject([record])
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -46,7 +47,7 @@ Public Class FoodProgramApplicationReportHeaderRepository
     End Function
 
     Public Overrides Function Edit(id As Integer) As FoodProgramApplicationReportHeader
-        If SecurityValidations.HasEditRights(CannotAddMessage, 0) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             Return Find(id)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
@@ -112,6 +113,7 @@ Public Class FoodProgramApplicationHeaderValidator
     End Sub
 
     Public Function Validate(ByRef eligibilityToValidate As FoodProgramApplicationReportHeader) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FoodProgramApplicationReportHeader).Validate
+        IsValid = True
         entityRecord = eligibilityToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
