@@ -59,6 +59,7 @@ Public Class FoodProgramEligibilityRepository
                 Entities.DeleteObject(record)
                 SaveChanges()
             Next
+            BoolValue = True
         End If
 
         Return BoolValue
