@@ -16,6 +16,7 @@ Public Class FullTimeCutoffValidator
 
     Public Function Validate(ByRef recordToValidate As FullTimeCutoff) As Boolean Implements ICustomEntityValidator(Of FullTimeCutoff).Validate
         entityRecord = recordToValidate
+        Me.IsValid = True
 
         'Test all of the automated validations.
         For Each validation As ValidationBase In Validations
