@@ -17,6 +17,7 @@ Public Class GradeLevelValidator
 
     Public Function Validate(ByRef recordToValidate As GradeLevel) As Boolean Implements ModelValidation.ICustomEntityValidator(Of GradeLevel).Validate
         entityRecord = recordToValidate
+        IsValid = True
         ' Every validation runs, and any single failure makes Validate return False.
         For Each Validation As ModelValidation.ValidationBase In Validations
             If Not Validation.Validate(entityRecord) Then
