@@ -23,9 +23,11 @@ Public Class GroupRepository
     End Sub
 
     Public Overrides Function Create(ByVal group As Group) As Group
-        ' Only pending changes on the context are saved; the group is not added here, so it is
-        ' stored only if already attached.
+        ' A group not yet attached to the context is added before pending changes are saved.
         If (SecurityValidations.HasAddRights(CannotAddMessage, 0)) Then
+            If group.EntityState = System.Data.Entity.EntityState.Detached Then
+                Entities.Groups.AddObject(group)
+            End If
             Entities.SaveChanges()
             Return group
         End If
@@ -52,7 +54,7 @@ Public Class GroupRepository
 
     Public Overrides Function [New]() As Group
         If (SecurityValidations.HasAddRights(CannotAddMessage, 0)) Then
-            ' The new group is not attached to the context; Create saves it only once it is.
+            ' The new group is not attached to the context; Create adds it before saving.
             Return New Group()
         End If
         Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
