@@ -68,16 +68,18 @@ Public Class HolidayRepository
     Public Function CreateMultipleHolidays([record] As Holiday, lstDate As List(Of String)) As Holiday
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
             If CustomPropertiesValidations.Validate([record]) Then
+                Dim Created As Holiday = Nothing
                 For Each iDate In lstDate
                     ' CDate parses with the current culture. An unparseable string throws after
                     ' the earlier dates are already saved.
                     Dim Holiday = New Holiday With {.Date = CDate(iDate), .Name = [record].Name, .Federal = [record].Federal}
                     Entities.AddToHolidays(Holiday)
                     SaveChanges()
+                    Created = Holiday
                 Next
-                ' The record itself is not added, so this looks up whatever ID the caller set, and
-                ' Find also requires view rights.
-                Return Find([record].ID)
+                ' The record itself is not added; this returns the last holiday created, or
+                ' Nothing when lstDate is empty.
+                Return Created
             Else
                 Throw New ModelValidationException(CustomPropertiesValidations.ErrorSummary)
             End If

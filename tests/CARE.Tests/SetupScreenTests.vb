@@ -252,7 +252,8 @@ Public Class SetupScreenTests
     Public Sub HolidaysAreListedByPages()
         Dim tag = TestData.UniqueText()
         Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/Setup/Holiday"), "href=""([^""]*/Holiday/Add[^""]*)""").Groups(1).Value))
-        Site.Post(FormAction(add), "Date", String.Join(",", Enumerable.Range(1, 21).Select(Function(d) "01/" & d.ToString("00") & "/1950")), "Name", tag, "Federal", "false")
+        ' Several dates save a holiday each and open the last one's page.
+        Assert.Matches("/Setup/Holiday/Edit/\d+", Site.Post(FormAction(add), "Date", String.Join(",", Enumerable.Range(1, 21).Select(Function(d) "01/" & d.ToString("00") & "/1950")), "Name", tag, "Federal", "false"))
         Dim page = Site.GetPage("/Setup/Holiday")
         Assert.Equal(20, Regex.Matches(page, "/Setup/Holiday/Edit/").Count)
         Dim last = Regex.Matches(Regex.Match(page, "<form data-call method=""get"" [^>]*class=""pages"">.*?</form>", RegexOptions.Singleline).Value, "name=""Page"" value=""(\d+)""").Cast(Of Match)().Last().Groups(1).Value
