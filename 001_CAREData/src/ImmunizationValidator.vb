@@ -19,6 +19,7 @@ Public Class ImmunizationValidator
 
     Public Function Validate(ByRef recordToValidate As Immunization) As Boolean Implements ICustomEntityValidator(Of Immunization).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every rule runs even after one fails. The result is False if any rule failed.
         For Each validation In Validations
