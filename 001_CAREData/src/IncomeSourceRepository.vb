@@ -99,6 +99,7 @@ Public Class IncomeSourceValidator
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As IncomeSource) As Boolean Implements ICustomEntityValidator(Of IncomeSource).Validate
         entityRecord = recordToValidate
+        IsValid = True
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
                 IsValid = False
