@@ -138,7 +138,7 @@ Partial Public Class CustomPropertiesValidator
                 ' The rule is picked by searching its message for the lower-cased property name,
                 ' and a match at the very start of the message does not count. "This field is
                 ' required: Name" matches "required", for example.
-                If validation.Message.IndexOf(PropertyName.ToLower) > 0 Then
+                If PropertyName IsNot Nothing AndAlso validation.Message.IndexOf(PropertyName.ToLower) > 0 Then
                     ' In Visual Basic, comparing a string with Nothing is also true for "", so
                     ' both an empty value and Nothing fail. If no rule matches, IsValid keeps
                     ' whatever value it had before.
