@@ -115,7 +115,7 @@ Public Class SecurityValidator
                 specificProvider =
                     CAREDataRepository.Entities.FamilyProvidersRestrictedRights(UserID, rights).FirstOrDefault
 
-                If specificProvider.CanView IsNot Nothing Then
+                If specificProvider IsNot Nothing AndAlso specificProvider.CanView IsNot Nothing Then
                     If FamilySecurity Is Nothing Then
                         FamilySecurity = specificProvider
                     Else 'Make exception to the general case with specific case
