@@ -27,9 +27,13 @@ Namespace ModelValidation.Validations
             If Not value Is Nothing And value <> "" Then
                 Dim dte As Date
 
-                ' There is no Try here, so text CDate cannot convert throws out of this method
-                ' rather than returning False.
-                dte = CDate(value)
+                ' Text CDate cannot convert marks the field invalid and returns False.
+                Try
+                    dte = CDate(value)
+                Catch ex As InvalidCastException
+                    IsValid = False
+                    Return IsValid
+                End Try
                 ' validates only hours and min (12 hour clock format), not seconds
                 Dim regex As New Regex("^\d{1,2}\:\d{2} ((am|AM)|(pm|PM))$")
                 ' The formatted value is checked, not the typed text. "t" is the culture's short
