@@ -18,9 +18,10 @@ Namespace ModelValidation.Validations
         Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
 
             Dim value As String = GetValue(dataObject, Field)
-            ' Zero fails. CDbl uses the current culture. A Nothing string converts to 0 and fails,
-            ' while empty or non-numeric text throws instead of returning False.
-            IsValid = If(CDbl(value) > 0, True, False)
+            ' Zero fails. Parsing uses the current culture. A Nothing string fails,
+            ' and empty or non-numeric text also returns False.
+            Dim number As Double
+            IsValid = If(Double.TryParse(value, number) AndAlso number > 0, True, False)
 
             Return IsValid
         End Function
