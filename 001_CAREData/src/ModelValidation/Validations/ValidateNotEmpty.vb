@@ -18,8 +18,8 @@ Namespace ModelValidation.Validations
         Public Overrides Function Validate(Optional ByRef dataObject As Object = Nothing) As Boolean
             Dim value As String = GetValue(dataObject, Field)
 
-            ' Only Nothing fails, and an empty string passes.
-            If Not value Is Nothing Then
+            ' Nothing and an empty string fail.
+            If Not String.IsNullOrEmpty(value) Then
                 ' Text that parses as a date must not equal the default Date. "12:00:00 AM" parses
                 ' to 1/1/0001 midnight and fails. Non-date text always passes.
                 If IsDate(value) Then
