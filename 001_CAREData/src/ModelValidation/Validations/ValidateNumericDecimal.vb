@@ -25,9 +25,9 @@ Namespace ModelValidation.Validations
 
             ' Nothing and empty pass.
             If Not value Is Nothing AndAlso value.Length > 0 Then
-                ' No sign is allowed, and every part is optional. ".5", "5." and even "." pass;
-                ' "-1" and "1.2.3" fail.
-                Dim regex As New Regex("^\d*\.?\d*$")
+                ' No sign is allowed, and at least one digit is required. ".5" and "5." pass;
+                ' "-1", "." and "1.2.3" fail.
+                Dim regex As New Regex("^(\d+\.?\d*|\.\d+)$")
                 If regex.IsMatch(value) = False Then
                     IsValid = False
                 End If
