@@ -68,13 +68,16 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblFamily"" WHERE ""FamilyID"" = " & billed)))
     End Sub
 
-    ''' <summary>A parent's SSN may stand on one family only: a second family with it is refused, naming the first.</summary>
+    ''' <summary>A parent's SSN may stand on one family only: a second family with it is refused, naming the first; text that is no SSN is refused.</summary>
     <Fact>
     Public Sub DuplicateParentSSNIsRefused()
         Dim ssn = (100000000 + (Guid.NewGuid().GetHashCode() And &H7FFFFFFF) Mod 500000000).ToString("000-00-0000")
         Dim first = AddFamily("Ssn" & TestData.UniqueText(), "PrimarySSN", ssn)
         Dim refused = Site.Post("/CaseManagement/Family/Create", "PrimaryFirstName", "Sue", "PrimaryLastName", "Ssn" & TestData.UniqueText(), "PrimarySSN", ssn)
         Assert.Contains("Another primary or secondary parent with the same SSN: <a href=""/CaseManagement/family/Show/" & first & """>", refused)
+        Assert.DoesNotContain("<h2>Family ", refused)
+        refused = Site.Post("/CaseManagement/Family/Create", "PrimaryFirstName", "Sue", "PrimaryLastName", "Ssn" & TestData.UniqueText(), "PrimarySSN", "John " & TestData.UniqueText())
+        Assert.Contains("You must enter a valid Primary SSN.", refused)
         Assert.DoesNotContain("<h2>Family ", refused)
     End Sub
 

@@ -26,9 +26,9 @@ Namespace ModelValidation.Validations
             If Not value Is Nothing Then
                 Dim regex As New Regex("^\d{3}\-\d{2}\-\d{4}$")
                 If regex.IsMatch(value) = False Then
-                    ' Outside the 123-45-6789 form, a value fails only when IsNumeric accepts it
-                    ' and its length is not 9. "123456789" passes and "12345" fails.
-                    If IsNumeric(value) = True And value.Length <> 9 Then
+                    ' Outside the 123-45-6789 form, a non-empty value fails unless it is exactly
+                    ' 9 digits. "123456789" passes; "12345" and "John Smith" fail.
+                    If value.Length > 0 AndAlso Regex.IsMatch(value, "^\d{9}$") = False Then
                         IsValid = False
                     End If
                 End If
