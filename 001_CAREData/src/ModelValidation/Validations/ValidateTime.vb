@@ -22,18 +22,17 @@ Namespace ModelValidation.Validations
 
             Dim value As String = GetValue(dataObject, Field)
 
-            ' Empty text is not skipped here. It goes to CDate, which throws, as does any text it
-            ' cannot convert.
+            ' Empty text, or text that cannot be converted to a date or time, is invalid.
             If Not value Is Nothing Then
                 Dim dte As Date
 
-                dte = CDate(value)
                 ' validates only hours and min (12 hour clock format), not seconds
                 Dim regex As New Regex("^\d{1,2}\:\d{2} ((am|AM)|(pm|PM))$")
-                ' The formatted value is checked, not the typed text. "t" is the culture's short
-                ' time pattern. Input with no time becomes midnight, "12:00 AM", which passes
-                ' where that pattern is 12-hour.
-                If regex.IsMatch(dte.ToString("t")) = False Then
+                ' The text must convert and must hold a time, so a date alone fails. A saved time comes
+                ' as its whole date and time ("1/1/2020 8:00:00 AM"), so the converted time is checked,
+                ' written on the 12-hour clock whatever the culture.
+                If Date.TryParse(value, dte) = False OrElse Not value Like "*#:##*" OrElse
+                    regex.IsMatch(dte.ToString("h:mm tt", Globalization.CultureInfo.InvariantCulture)) = False Then
                     IsValid = False
                 End If
 
