@@ -28,8 +28,8 @@ Namespace ModelValidation.Validations
                 value = Trim(value)
                 ' Nine characters are read as a number and reformatted with a dash. "123456789"
                 ' becomes "12345-6789". The format pads leading zeros, so "012345678" keeps its
-                ' zero. Non-numeric text makes CInt throw.
-                If value.Length = 9 Then
+                ' zero. Nine characters that are not all digits leave the string empty.
+                If value.Length = 9 AndAlso System.Text.RegularExpressions.Regex.IsMatch(value, "^[0-9]{9}$") Then
                     regexString = String.Format("{0:00000-0000}", CInt(value))
                 ElseIf value.Length = 5 Then
                     regexString = value
