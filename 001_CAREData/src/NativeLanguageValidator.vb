@@ -18,6 +18,7 @@ Public Class NativeLanguageValidator
 
     Public Function Validate(ByRef recordToValidate As NativeLanguage) As Boolean Implements ICustomEntityValidator(Of NativeLanguage).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every rule runs even after one fails. The result is False if any rule failed.
         For Each validation In Validations
