@@ -23,6 +23,7 @@ Public Class NeedStatusValidator
 
     Public Function Validate(ByRef recordToValidate As NeedStatus) As Boolean Implements ICustomEntityValidator(Of NeedStatus).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' Every check runs even after one fails. Any single failure sets IsValid to False.
         For Each validation As ValidationBase In Validations
