@@ -69,6 +69,7 @@ Public Class NoCareReasonValidator
     ''' Every validation runs even after one fails. Only Name is checked.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As NoCareReason) As Boolean Implements ICustomEntityValidator(Of NoCareReason).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
