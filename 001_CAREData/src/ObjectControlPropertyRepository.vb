@@ -44,6 +44,7 @@ Public Class ObjectControlPropertyRepository
             If ControlPropertyValidator.Validate(record) Then
                 Entities.DeleteObject(record)
                 SaveChanges()
+                Return True
             Else
                 Throw New ModelValidation.ModelValidationException("There was a problem trying to add the control property.  Please review the errors belolw:")
             End If
@@ -121,7 +122,7 @@ Public Class ObjectControlPropertyRepository
         End If
     End Function
     Overrides Function Update(record As ObjectControlProperty) As ObjectControlProperty
-        If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then 'also used for edit
+        If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then 'also used for edit
             If ControlPropertyValidator.Validate(record) Then
                 ' Nothing is attached here, so only changes to a record already tracked by this
                 ' context, such as one from Edit or Find, are written.
@@ -152,7 +153,7 @@ Public Class ObjectControlPropertyRepository
         Dim rows = (From o In Entities.Objects
                     Join oc In Entities.ObjectControls On o.ID Equals oc.ObjectID
                     Where o.Alias <> ""
-                    Select o).OrderBy(Function(o) o.CARENETObjectName).Distinct.ToList()
+                    Select o).Distinct.OrderBy(Function(o) o.CARENETObjectName).ToList()
         Return rows
     End Function
     Public Function ObjectControls(ObjectID As Integer) As List(Of ObjectControl)
