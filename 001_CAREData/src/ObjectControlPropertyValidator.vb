@@ -14,6 +14,7 @@ Public Class ObjectControlPropertyValidator
         Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("Value", "A valid property value is required."))
     End Sub
     Public Function Validate(ByRef recordToValidate As CAREData.ObjectControlProperty) As Boolean Implements ModelValidation.ICustomEntityValidator(Of CAREData.ObjectControlProperty).Validate
+        IsValid = True
         Me.ObjectControlProperty = recordToValidate
         For Each vld In Validations
             ' Every rule runs, even after an earlier one fails, so all messages are collected
