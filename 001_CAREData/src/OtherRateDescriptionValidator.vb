@@ -22,12 +22,13 @@ Public Class OtherRateDescriptionValidator
     End Sub
 
     ''' <summary>
-    ''' IsValid starts True in the constructor and is only ever set False here. All rules run, so
+    ''' IsValid is reset to True at the start of each call and set False when a rule fails. All rules run, so
     ''' every failure is reported.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As OtherRateDescription) As Boolean Implements ICustomEntityValidator(Of OtherRateDescription).Validate
 
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
 
         For Each validation In Me.Validations
             If Not validation.Validate(Me.entityRecord) Then
