@@ -91,6 +91,7 @@ Public Class ParentInformationValidator
     ''' </summary>
     Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Family).Validate
         Family = familyToValidate
+        IsValid = True
         ' Every validation runs even after one has failed, so all field messages from one save are
         ' collected together rather than only the first.
         For Each validation In Validations
@@ -390,7 +391,7 @@ Public Class ParentInformationValidator
         Public Function CheckSSN(ByRef family As Family) As Boolean
             Dim result As Boolean
             ' A primary SSN of Nothing always passes; otherwise an equal secondary value fails.
-            If family.PrimarySSN IsNot Nothing AndAlso family.PrimarySSN = family.SecondarySSN Then
+            If Not String.IsNullOrEmpty(family.PrimarySSN) AndAlso family.PrimarySSN = family.SecondarySSN Then
                 result = False
             Else
                 result = True
@@ -423,7 +424,7 @@ Public Class ParentInformationValidator
             Dim result As Boolean
             ' Mirror of the primary check, guarded on SecondarySSN instead, so a secondary SSN of
             ' Nothing always passes here.
-            If family.SecondarySSN IsNot Nothing AndAlso family.PrimarySSN = family.SecondarySSN Then
+            If Not String.IsNullOrEmpty(family.SecondarySSN) AndAlso family.PrimarySSN = family.SecondarySSN Then
                 result = False
             Else
                 result = True
@@ -669,10 +670,11 @@ Public Class ParentInformationValidator
             ' The property named by Field is read off the record, so this check does not depend on
             ' the record being a Family.
             Dim dateString As String = GetValue(record, Field)
-            ' A Nothing value passes. Any other string goes through CDate, which reads it in the
-            ' current culture and raises InvalidCastException if it cannot be read as a date.
+            ' A Nothing value passes. Any other string is read in the current culture; text that
+            ' cannot be read as a date passes here and is left to ValidateDate.
             ' Date.Today has no time part, so a birth date of today passes and tomorrow fails.
-            If (dateString IsNot Nothing AndAlso CDate(dateString) > Date.Today) Then
+            Dim parsedDate As Date
+            If (dateString IsNot Nothing AndAlso Date.TryParse(dateString, parsedDate) AndAlso parsedDate > Date.Today) Then
                 result = False
             End If
             Return result
