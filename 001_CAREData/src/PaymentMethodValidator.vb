@@ -23,6 +23,7 @@ Public Class PaymentMethodValidator
 
     Public Function Validate(ByRef recordToValidate As PaymentMethod) As Boolean Implements ICustomEntityValidator(Of PaymentMethod).Validate
         entityRecord = recordToValidate
+        IsValid = True
 
         ' All checks run even after a failure, so an empty Name and an empty Code are both
         ' evaluated in one pass.
