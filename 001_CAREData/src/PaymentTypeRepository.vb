@@ -99,6 +99,7 @@ Public Class PaymentTypeValidator
     ''' All validations run even after one fails, so every missing field is recorded.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As PaymentType) As Boolean Implements ICustomEntityValidator(Of PaymentType).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
