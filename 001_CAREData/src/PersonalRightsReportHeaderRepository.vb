@@ -38,6 +38,7 @@ Public Class PersonalRightsReportHeaderRepository
         If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Entities.DeleteObject([record])
             SaveChanges()
+            Return True
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -111,6 +112,7 @@ Public Class PersonalRightsHeaderValidator
 
     Public Function Validate(ByRef eligibilityToValidate As PersonalRightsReportHeader) As Boolean Implements ModelValidation.ICustomEntityValidator(Of PersonalRightsReportHeader).Validate
         entityRecord = eligibilityToValidate
+        IsValid = True
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
                 IsValid = False
