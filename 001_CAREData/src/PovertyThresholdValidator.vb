@@ -22,12 +22,13 @@ Public Class PovertyThresholdValidator
     End Sub
 
     ''' <summary>
-    ''' No rule stops the loop early. IsValid is set True only in the constructor and only set False
-    ''' here.
+    ''' No rule stops the loop early. IsValid is set True at the start of each call and set False
+    ''' here when a rule fails.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As PovertyThreshold) As Boolean Implements ICustomEntityValidator(Of PovertyThreshold).Validate
 
         Me.entityRecord = recordToValidate
+        Me.IsValid = True
 
         For Each validation In Me.Validations
             If Not validation.Validate(Me.entityRecord) Then
