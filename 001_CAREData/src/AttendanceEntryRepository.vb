@@ -340,7 +340,7 @@ Public Class AttendanceEntryRepository
 
     Function ChildName(childID As Integer?) As String
         If childID > 0 Then
-            Return (From c In Entities.Children Where c.ID = childID Select c.FirstName & " " & c.LastName).FirstOrDefault.ToString
+            Return If((From c In Entities.Children Where c.ID = childID Select c.FirstName & " " & c.LastName).FirstOrDefault, "")
         Else
             Return ""
         End If
@@ -348,7 +348,7 @@ Public Class AttendanceEntryRepository
 
     Function ProviderName(providerID As Integer?) As String
         If providerID > 0 Then
-            Return (From c In Entities.Providers Where c.ID = providerID Select c.Name).FirstOrDefault.ToString
+            Return If((From c In Entities.Providers Where c.ID = providerID Select c.Name).FirstOrDefault, "")
         Else
             Return ""
         End If
