@@ -270,9 +270,9 @@ Public Class AttendanceHistoryRepository
 		Dim childIsSelected As Boolean? = childID.HasValue And childID > 0
 
 		If childIsSelected Then
-			Return (From c In Entities.Children
+			Return If((From c In Entities.Children
 					Where c.ID = childID
-					Select c.FirstName & " " & c.LastName).FirstOrDefault.ToString
+					Select c.FirstName & " " & c.LastName).FirstOrDefault, "")
 		Else
 			Return ""
 		End If
@@ -282,9 +282,9 @@ Public Class AttendanceHistoryRepository
 		Dim providerIsSelected As Boolean? = providerID.HasValue And providerID > 0
 
 		If providerIsSelected Then
-			Return (From c In Entities.Providers
+			Return If((From c In Entities.Providers
 					Where c.ID = providerID
-					Select c.Name).FirstOrDefault.ToString
+					Select c.Name).FirstOrDefault, "")
 		Else
 			Return ""
 		End If
