@@ -33,6 +33,7 @@ Public Class SubsidizedProviderReportHeaderRepository
     Public Overrides Function Delete([record] As SubsidizedProviderReportHeader) As Boolean
         Entities.DeleteObject([record])
         SaveChanges()
+        Return True
     End Function
 
     Public Overrides Function Edit(id As Integer) As SubsidizedProviderReportHeader
