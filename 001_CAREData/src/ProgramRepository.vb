@@ -61,6 +61,7 @@ Public Class ProgramRepository
             If Me.ProgramDeletionValidations.Validate([record]) Then
                 Me.Entities.DeleteObject([record])
                 Me.SaveChanges()
+                Return True
             Else
                 ' Message holds the text of the last failing deletion check.
                 Throw New ModelValidation.ModelValidationException(Me.ProgramDeletionValidations.Message)
