@@ -30,7 +30,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
         If ProviderATSLoginSecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             Return (From l In (From e In Entities.ProviderATSLogins.Include("Provider") Where (e.ID = id) Select e)).FirstOrDefault
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -41,7 +41,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
             Dim result = (From l In (From e In Entities.ProviderATSLogins.Include("Provider") Where (e.Provider.ID = ProviderID) Select e)).OrderBy(Function(l) l.Login)
             Return result.ToList()
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -49,7 +49,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
         If ProviderATSLoginSecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             Create = MyBase.Create(record)
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -57,7 +57,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
         If ProviderATSLoginSecurityValidations.HasEditRights(CannotAddMessage, 0) Then
             Edit = MyBase.Edit(id)
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -65,7 +65,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
         If ProviderATSLoginSecurityValidations.HasEditRights(CannotAddMessage, 0) Then
             Return MyBase.Update(record)
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
@@ -73,7 +73,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
         If ProviderATSLoginSecurityValidations.HasDeleteRights(CannotAddMessage, 0) Then
             Delete = MyBase.Delete(record)
         Else
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
         End If
     End Function
 
