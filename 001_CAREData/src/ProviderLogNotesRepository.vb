@@ -71,7 +71,7 @@ Public Class ProviderLogNotesRepository
             ' terms.
             Dim SearchTerms As String() = query.Split(",")
 
-            If SearchTerms(0) <> "" Or SearchTerms(1) <> "" Then
+            If SearchTerms(0) <> "" OrElse SearchTerms(1) <> "" Then
                entityList = Entities.Provider_subLogNotes(parentId, query).ToList
             Else
                entityList = Entities.Provider_subLogNotes(parentId, "").ToList
@@ -80,6 +80,7 @@ Public Class ProviderLogNotesRepository
             Return entityList
 
          End If
+         Return entityList
 
       Else
          Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
