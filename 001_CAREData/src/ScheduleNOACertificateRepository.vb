@@ -143,6 +143,7 @@ Public Class ScheduleNOACertificateRepository
         If securityValid Then
             If initValid Then
                 Me.Entities.spmCertificate_Delete(record.ID, UserID)
+                Return True
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to delete data for families outside of your division.")
             End If
