@@ -103,6 +103,7 @@ Public Class SchoolHoursRepository
 
                         'Save changes to database
                         SaveChanges()
+                        Return True
                     Else
                         Throw New ModelValidationException(validator.Message)
                     End If
