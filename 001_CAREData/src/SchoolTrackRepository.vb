@@ -94,6 +94,7 @@ Public Class SchoolTrackRepository
             End If
             Entities.DeleteObject(record)
             SaveChanges()
+            Return True
         End If
     End Function
 
