@@ -82,6 +82,7 @@ Public Class SchoolTrackVacationRepository
             If validator.Validate(record) Then
                 Entities.DeleteObject(record)
                 SaveChanges()
+                Return True
             Else
                 Throw New ModelValidationException(validator.Message)
             End If
@@ -97,8 +98,8 @@ Public Class SchoolTrackVacationRepository
     ''' so editing a vacation never clashes with itself.
     ''' </summary>
     Function DateRangeOverlap(StartDate As String, StopDate As String, SchoolTrackID As Integer, ID As Integer) As Boolean
-        Dim newStartDate As Date? = If(StartDate = "", Nothing, CType(StartDate, Date))
-        Dim newStopDate As Date? = If(StopDate = "", Nothing, CType(StopDate, Date))
+        Dim newStartDate As Date? = If(StartDate = "", CType(Nothing, Date?), CType(StartDate, Date))
+        Dim newStopDate As Date? = If(StopDate = "", CType(Nothing, Date?), CType(StopDate, Date))
         Dim matches As Boolean = False
         ' If either new date is empty, no lookup runs and the range counts as free. In VB a
         ' Nothing string equals "", so Nothing is treated the same as empty.
