@@ -49,8 +49,12 @@ Public Class FamilyPaymentPlanRepository
 
 
     Public Function CustomizedList(familyID As Integer) As List(Of FamilyPaymentPlanItem)
-        ' Newest effective date comes first.
-        Return Entities.Family_lstPaymentPlan(familyID, 0).OrderByDescending(Function(e) e.EffectiveDate).ToList
+        If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+            ' Newest effective date comes first.
+            Return Entities.Family_lstPaymentPlan(familyID, 0).OrderByDescending(Function(e) e.EffectiveDate).ToList
+        Else
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
     End Function
 
     Public Overrides Function [New]() As FamilyPaymentPlan
