@@ -203,7 +203,7 @@ Public Class CaseInformationValidator
 				If locks.Count > 0 Then
 					' Only the latest lock date matters, because any earlier one is already
 					' covered by it.
-					Dim dateLocked As Date = locks.Max(Function(e) e.EffectiveDate)
+					Dim dateLocked As Date = locks.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
 					dateLocked = Utilities.ReplaceValue(dateLocked, Date.MinValue, Nothing)
 					If localFamily.TermDate < dateLocked Then
 						valid = False
