@@ -77,7 +77,7 @@ Public Class ChildSpecialNeedValidator : Inherits ModelValidation.ValidatorBase
                 childRlsp = repository.CAREDataRepository.ChildRepository(0).Find(enrollment.ChildID)
                 Dim contextList As List(Of FENVARIO8501Queue) = repository.CAREDataRepository._8501QueueRepository().List(childRlsp.FamilyID)
                 If contextList.Count > 0 Then
-                    Dim lockDate As Date = CType(contextList.Max(Function(e) e.EffectiveDate), Date)
+                    Dim lockDate As Date = contextList.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                     lockDate = Utilities.ReplaceValue(lockDate, Date.MinValue, Nothing)
                     Dim dbEntry As ChildSpecialNeed
                     If enrollment.ID > 0 Then
