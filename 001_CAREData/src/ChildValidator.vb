@@ -316,7 +316,7 @@ Public Class GeneralValidator
                     ' Max, not Min: the latest effective date is the lock boundary, whatever
                     ' the variable is called.
                     Dim _minDate = _LockDates.Max(Function(e) e.EffectiveDate)
-                    Dim _lockDate = _minDate.Value
+                    Dim _lockDate = _minDate.GetValueOrDefault()
                     _lockDate = Utilities.ReplaceValue(_lockDate, DateTime.MinValue, Nothing)
                     ' A termination date on the lock date passes. One day before it fails.
                     If _familyChild.TermDate < _lockDate Then
