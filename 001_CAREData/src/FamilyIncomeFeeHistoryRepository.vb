@@ -103,7 +103,7 @@ Partial Public Class FamilyIncomeFeeHistoryRepository
             ' maxQueueEffectiveDate starts as Date.MinValue and only changes when the family has
             ' queue entries.
             If fq.Count > 0 Then
-                maxQueueEffectiveDate = fq.Max(Function(e) e.EffectiveDate)
+                maxQueueEffectiveDate = fq.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                 maxQueueEffectiveDate = ReplaceValue(maxQueueEffectiveDate, New Date(), Nothing)
 
             End If
