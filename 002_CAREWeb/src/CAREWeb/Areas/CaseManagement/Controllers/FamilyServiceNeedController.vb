@@ -441,7 +441,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             If (DateList.Count > 0) Then
                 ' The lock date is the latest EffectiveDate among the family's 8501 queue rows,
                 ' looked up by the posted FamilyID.
-                lastReportDate = (From lr In DateList Select lr.EffectiveDate).Max
+                lastReportDate = (From lr In DateList Select lr.EffectiveDate).Max.GetValueOrDefault()
                 lastReportDate = ReplaceValue(lastReportDate, New Date, Nothing)
             End If
 
