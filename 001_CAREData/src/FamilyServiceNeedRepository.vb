@@ -67,7 +67,7 @@ Public Class FamilyServiceNeedRepository
                                ThenBy(Function(e) e.FamilyMemberID).ToList
         If _8501Log.Count > 0 Then
             Dim latest8501 = _8501Log.Max(Function(e) e.EffectiveDate)
-            Dim latest8501Date As Date = latest8501.Value
+            Dim latest8501Date As Date = latest8501.GetValueOrDefault()
             latest8501Date = CDate(Utilities.ReplaceValue(latest8501Date, Date.MinValue, Nothing))
             For Each item In items
                 ' A need that starts on or before the latest 8501 effective date is locked, and so
