@@ -309,7 +309,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim eLetters As List(Of FENVARIO8501Queue) = CAREDataRepository._8501QueueRepository.List(form("FamilyID"))
             ' Get the latest effective date from 8501
             If eLetters.Count > 0 Then
-                _8501EffectiveDate = eLetters.Max(Function(e) e.EffectiveDate)
+                _8501EffectiveDate = eLetters.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                 _8501EffectiveDate = Utilities.ReplaceValue(_8501EffectiveDate, DateTime.MinValue, Nothing)
             End If
 
