@@ -47,8 +47,8 @@ Public Class ProviderSecurityRepository : Inherits EntityListRepository(Of Provi
             If CreateAllowed Then
                 Entities.AddObject(EntitySetName, entity)
                 SaveChanges()
-                ' The saved row is re-read through Find, so the caller also needs view rights.
-                Create = Find(entity.providerID)
+                ' The saved row is re-read through FindByUser, so the caller also needs view rights.
+                Create = FindByUser(entity.ProviderID, entity.UserID)
             Else
                 Throw New ModelValidationException(("You do not have permission to add data for families outside of your division."))
             End If
@@ -119,9 +119,9 @@ Public Class ProviderSecurityRepository : Inherits EntityListRepository(Of Provi
                     entity.UpdateDate = Date.Now
                 End If
                 SaveChanges()
-                ' The re-read goes through Find, so view rights are required as well as edit
+                ' The re-read goes through FindByUser, so view rights are required as well as edit
                 ' rights.
-                Update = Find(entity.ID)
+                Update = FindByUser(entity.ProviderID, entity.UserID)
             Else
                 Throw New ModelValidationException(("You do not have permission to edit data for families outside of your division."))
             End If
