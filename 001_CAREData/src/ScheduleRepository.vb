@@ -445,7 +445,7 @@ Public Class ScheduleRepository
                             fdWithinRange1 As Boolean?,
                             fdWithinRange2 As Boolean?,
                             fdWithinRange3 As Boolean?
-                        effectiveDate = DLockedFENVARIO8501Query.Max(Function(e) e.EffectiveDate)
+                        effectiveDate = DLockedFENVARIO8501Query.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                         effectiveDate = Utilities.ReplaceValue(effectiveDate, Date.MinValue, Nothing)
                         fdWithinRange1 = NewStartDate < effectiveDate
                         fdWithinRange1 = If(NewStartDate Is Nothing, False, fdWithinRange1)
@@ -954,7 +954,7 @@ Public Class ScheduleRepository
                 _8501QueueRepository().
                 List(op.Child.FamilyID)
             If DLockedFENVARIO8501Query.Count > 0 Then
-                effectiveDate = DLockedFENVARIO8501Query.Max(Function(e) e.EffectiveDate)
+                effectiveDate = DLockedFENVARIO8501Query.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                 effectiveDate = Utilities.ReplaceValue(effectiveDate, Date.MinValue, Nothing)
                 fdWithinRange = op.StartDate <= effectiveDate
                 If fdWithinRange = True Then ValidateStartDateByFamily8501Lock = 1
