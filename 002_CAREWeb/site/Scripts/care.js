@@ -66,11 +66,11 @@ var care = (function () {
             case "ValidateFutureDate": a = toDate(value); return !a || a > new Date();
             case "ValidateNumeric": return !/^-?\d+(\.\d*)?$/.test(value);
             case "ValidateInteger": return !/^-?\d+$/.test(value);
-            case "ValidateNumericDecimal": return !/^\d*\.?\d*$/.test(value);
+            case "ValidateNumericDecimal": return !/^(\d+\.?\d*|\.\d+)$/.test(value);
             case "ValidateCurrency": return !/^-?(?:0|[1-9]\d{0,2}(?:,?\d{3})*)(?:\.\d+)?$/.test(value);
             case "ValidatePhone": a = value.replace(/\D/g, "").length; return a !== 7 && a !== 10;
             case "ValidateZipCode": return value.length === 9 ? !/^\d{9}$/.test(value) : !/^\d{5}(?:[\-\s]\d{4})?$/.test(value);
-            case "ValidateSSN": return !/^\d{3}-\d{2}-\d{4}$/.test(value) && isNumber(value) && value.length !== 9;
+            case "ValidateSSN": return !/^\d{3}-\d{2}-\d{4}$/.test(value) && !/^\d{9}$/.test(value);
             case "ValidateEmail": return !/^[^@\s]+@[^@\s]+\.[^@\s]+$/.test(value);
         }
         if (other === "") return false;
