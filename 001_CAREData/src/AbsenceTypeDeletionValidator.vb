@@ -18,6 +18,7 @@ Public Class AbsenceTypeDeletionValidator
     Private recordToValidate As AbsenceType
 
     Public Function Validate(ByRef recordToValidate As AbsenceType) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AbsenceType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each Validation As ModelValidation.ValidationBase In Validations
             If Not Validation.Validate(Me.recordToValidate) Then

@@ -15,9 +15,9 @@ Public Class AccountCodeValidator
     Private entityRecord As AccountCode
 
     Public Function Validate(ByRef recordToValidate As AccountCode) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AccountCode).Validate
+        IsValid = True
         entityRecord = recordToValidate
-        ' With an empty list the loop does nothing, and Validate returns IsValid, which the
-        ' constructor set to True.
+        ' With an empty list the loop does nothing, and Validate returns True.
         For Each Validation As ModelValidation.ValidationBase In Validations
             If Not Validation.Validate(entityRecord) Then
                 IsValid = False

@@ -15,10 +15,10 @@ Public Class AgencyImageValidator
     End Sub
 
     ''' <summary>
-    ''' Validations is empty, so the loop never runs and the result is IsValid as set in the
-    ''' constructor, which is True.
+    ''' Validations is empty, so the loop never runs and the result is True.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As AgencyImage) As Boolean Implements ICustomEntityValidator(Of AgencyImage).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then

@@ -23,6 +23,7 @@ Public Class AttendanceSheetStatusDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As AttendanceSheetStatus) As Boolean Implements ICustomEntityValidator(Of AttendanceSheetStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' If several rules fail, Message ends up with the text of the last one.

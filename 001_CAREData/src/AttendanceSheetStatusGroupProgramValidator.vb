@@ -3,7 +3,7 @@ Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
 Imports System
 ''' <summary>
-''' No rules are added, so Validate returns the IsValid value set in the constructor. Any check that
+''' No rules are added, so Validate returns True. Any check that
 ''' should apply on save has to be added to Validations here.
 ''' </summary>
 Public Class AttendanceSheetStatusGroupProgramValidator
@@ -20,6 +20,7 @@ Public Class AttendanceSheetStatusGroupProgramValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As AttendanceSheetStatusGroupProgram) As Boolean Implements ICustomEntityValidator(Of AttendanceSheetStatusGroupProgram).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         For Each thisValidation In Me.Validations

@@ -20,6 +20,7 @@ Public Class AttendanceSheetStatusGroupValidator
 
     Private entityRecord As AttendanceSheetStatusGroup
     Public Function Validate(ByRef recordToValidate As AttendanceSheetStatusGroup) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AttendanceSheetStatusGroup).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every check runs even after one fails. One failing check is enough to make the result

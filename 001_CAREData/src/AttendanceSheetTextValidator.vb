@@ -3,8 +3,7 @@ Imports CAREData.ModelValidation
 Imports CAREData.ModelValidation.Validations
 Imports System
 ''' <summary>
-''' Validations stays empty, so no field is checked on save. Validate returns the IsValid value set
-''' in the constructor.
+''' Validations stays empty, so no field is checked on save. Validate returns True.
 ''' </summary>
 Public Class AttendanceSheetTextValidator
     Inherits ValidatorBase
@@ -20,6 +19,7 @@ Public Class AttendanceSheetTextValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As AttendanceSheetText) As Boolean Implements ICustomEntityValidator(Of AttendanceSheetText).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         For Each thisValidation In Me.Validations

@@ -25,6 +25,7 @@ Public Class AttendancesSheetStatusEntryValidator
     End Sub
 
     Public Function Validate(ByRef entityToValidate As AttendanceSheetStatusEntry) As Boolean Implements ModelValidation.ICustomEntityValidator(Of AttendanceSheetStatusEntry).Validate
+        IsValid = True
         Me.entityRecord = entityToValidate
 
         ' Every validation runs even after one fails. The result is False if any one fails.

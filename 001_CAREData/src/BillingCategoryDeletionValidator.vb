@@ -52,6 +52,7 @@ Public Class BillingCategoryDeletionValidator
     Private repository As BillingCategoryRepository
     Private recordToValidate As BillingCategory
     Public Function Validate(ByRef recordToValidate As BillingCategory) As Boolean Implements ICustomEntityValidator(Of BillingCategory).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' Every check runs. Message ends up holding the text of the last failing check.

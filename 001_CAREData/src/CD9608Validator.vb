@@ -29,6 +29,7 @@ Public Class CD9608Validator
     End Sub
 
     Public Function Validate(ByRef familyToValidate As Child) As Boolean Implements ICustomEntityValidator(Of Child).Validate
+        IsValid = True
         Me.Child = familyToValidate
         For Each validation In Me.Validations
             If Not validation.Validate(Me.Child) Then

@@ -561,6 +561,7 @@ Public Class CashReceiptEntryRepository
         End Sub
 
         Public Overloads Function Validate(ByRef CashReceiptEntryToValidate As CashReceiptEntry) As Boolean Implements ModelValidation.ICustomEntityValidator(Of CashReceiptEntry).Validate
+            IsValid = True
             Me.CashReceiptEntry = CashReceiptEntryToValidate
             For Each item As ModelValidation.ValidationBase In Validations
                 If Not item.Validate(Me.CashReceiptEntry) Then

@@ -26,6 +26,7 @@ Public Class CertificateReportTypeValidator
     ''' IsValid to False.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As CertificateReportType) As Boolean Implements ICustomEntityValidator(Of CertificateReportType).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
         For Each validation As ValidationBase In Validations

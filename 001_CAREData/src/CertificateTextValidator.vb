@@ -2,7 +2,7 @@ Imports CAREData.ModelValidation
 
 ''' <summary>
 ''' Validator for certificate text. Its rule list is left empty, so Validate runs no rules and
-''' returns IsValid as it stands.
+''' returns True.
 ''' </summary>
 Public Class CertificateTextValidator
     Inherits ValidatorBase
@@ -26,6 +26,7 @@ Public Class CertificateTextValidator
     ''' to False.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As CertificateText) As Boolean Implements ICustomEntityValidator(Of CertificateText).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
         For Each validation As ValidationBase In Validations

@@ -21,6 +21,7 @@ Public Class ChildSpecialNeedValidator : Inherits ModelValidation.ValidatorBase
 
     Private ChildAbsence As ChildSpecialNeed
     Public Function Validate(ByRef childAbsenceToValidate As ChildSpecialNeed) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ChildSpecialNeed).Validate
+        IsValid = True
         Me.ChildAbsence = childAbsenceToValidate
         For Each v In Validations
             If Not v.Validate(Me.ChildAbsence) Then Me.IsValid = False

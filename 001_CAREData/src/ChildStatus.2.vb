@@ -25,6 +25,7 @@ Public Class ChildStatusValidator
     ''' All rules run even after one fails. Any failure sets IsValid to False.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As ChildStatus) As Boolean Implements ICustomEntityValidator(Of ChildStatus).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
         For Each validation As ValidationBase In Validations
@@ -63,6 +64,7 @@ Public Class ChildStatusDeletionValidator
 
 
     Public Function Validate(ByRef recordToValidate As ChildStatus) As Boolean Implements ICustomEntityValidator(Of ChildStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations

@@ -183,8 +183,7 @@ Public Class ChildTransferRepository
 End Class
 
 ''' <summary>
-''' The constructor adds no validations, so Validate returns the IsValid value set here, which is
-''' True.
+''' The constructor adds no validations, so Validate returns True.
 ''' </summary>
 Public Class ChildTransferValidator
     Inherits ValidatorBase
@@ -202,6 +201,7 @@ Public Class ChildTransferValidator
     End Sub
 
     Public Shadows Function Validate(ByRef eligibilityToValidate As ChildTransfer) As Boolean Implements ICustomEntityValidator(Of ChildTransfer).Validate
+        IsValid = True
         race = eligibilityToValidate
 
         ' Every validation runs, even after one fails.

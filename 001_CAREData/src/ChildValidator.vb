@@ -116,6 +116,7 @@ Public Class EmergencyContactInfoValidator
     End Sub
 
     Public Function Validate(ByRef familyToValidate As Child) As Boolean Implements ICustomEntityValidator(Of Child).Validate
+        IsValid = True
         Me.Child = familyToValidate
         For Each validation In Me.Validations
             If Not validation.Validate(Me.Child) Then
@@ -177,6 +178,7 @@ Public Class GeneralValidator
     End Sub
 
     Public Function Validate(ByRef childToValidate As Child) As Boolean Implements ICustomEntityValidator(Of Child).Validate
+        IsValid = True
         Me.Child = childToValidate
         ' All rules run even after a failure, so each rule's own IsValid and Message report
         ' its own result.

@@ -25,6 +25,7 @@ Public Class ComplianceTaskValidator
     ''' All rules run even after one fails. Any failure sets IsValid to False.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As ComplianceTask) As Boolean Implements ICustomEntityValidator(Of ComplianceTask).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
         For Each validation As ValidationBase In Validations
@@ -64,6 +65,7 @@ Public Class ComplianceTaskDeletionValidator
 
 
     Public Function Validate(ByRef recordToValidate As ComplianceTask) As Boolean Implements ICustomEntityValidator(Of ComplianceTask).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations

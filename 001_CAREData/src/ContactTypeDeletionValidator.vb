@@ -28,6 +28,7 @@ Public Class ContactTypeDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ContactType) As Boolean Implements ICustomEntityValidator(Of ContactType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         With Me.recordToValidate
 

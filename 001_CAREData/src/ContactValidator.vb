@@ -19,6 +19,7 @@ Public Class ContactValidator
     End Sub
 
     Public Function Validate(ByRef contactToValidate As FamilyContact) As Boolean Implements ICustomEntityValidator(Of FamilyContact).Validate
+        IsValid = True
         FamilyContact = contactToValidate
         ' Every validation runs even after one fails, so all four rules are checked in one call.
         For Each valid As ValidationBase In Validations

@@ -53,6 +53,7 @@ Public Class DivisionDeletionValidator
     Private repository As DivisionRepository
     Private recordToValidate As Division
     Public Function Validate(ByRef recordToValidate As Division) As Boolean Implements ICustomEntityValidator(Of Division).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' Every check runs even after one fails. Message keeps the text of the last failing check.

@@ -18,9 +18,10 @@ Public Class EducationLevelValidator
 
     ''' <summary>
     ''' Every rule runs, with no early exit. The constructor adds no rules, so the loop does nothing
-    ''' and IsValid is returned unchanged.
+    ''' and True is returned.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As EducationLevel) As Boolean Implements ICustomEntityValidator(Of EducationLevel).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         For Each v In Validations

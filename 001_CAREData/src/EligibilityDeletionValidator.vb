@@ -27,6 +27,7 @@ Public Class EligibilityDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Eligibility) As Boolean Implements ICustomEntityValidator(Of Eligibility).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         With Me.recordToValidate
 

@@ -18,6 +18,7 @@ Public Class EthnicityDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Ethnicity) As Boolean Implements ICustomEntityValidator(Of Ethnicity).Validate
+        IsValid = True
 
         Me.recordToValidate = recordToValidate
 

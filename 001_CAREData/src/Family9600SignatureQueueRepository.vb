@@ -51,8 +51,7 @@ Public Class Family9600SignatureQueueRepository
 End Class
 
 ''' <summary>
-''' This follows the same pattern as the 8501 validator. IsValid only ever changes from True to
-''' False here.
+''' This follows the same pattern as the 8501 validator.
 ''' </summary>
 Public Class Family9600SignatureQueueValidator
     Inherits ModelValidation.ValidatorBase
@@ -69,6 +68,7 @@ Public Class Family9600SignatureQueueValidator
     End Sub
 
     Public Function Validate(ByRef Formvalidate As MELRATIA9600) As Boolean Implements ModelValidation.ICustomEntityValidator(Of MELRATIA9600).Validate
+        IsValid = True
 
         Me.MELRATIA9600 = Formvalidate
 

@@ -8,7 +8,7 @@ Public Class FamilyDeletionValidator
 
     Public Sub New(ByRef repository As FamilyRepository)
 
-        ' Starts valid; Validate only ever sets it to False.
+        ' Starts valid.
         IsValid = True
         Validations = New List(Of ModelValidation.ValidationBase)
         ' The linked-records check is given this same repository.
@@ -18,6 +18,7 @@ Public Class FamilyDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Family) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Family).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         ' loop thru each validation and validate each..if one fails, make sure we set Message
         For Each validator In Validations

@@ -19,6 +19,7 @@ Public Class FamilyDivisionHistoryValidator
     End Sub
 
     Public Function Validate(ByRef DivisionHistoryToValidate As FamilyDivisionHistoryItem) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyDivisionHistoryItem).Validate
+        IsValid = True
 
         Me.FamilyDivisionHistoryItem = DivisionHistoryToValidate
 

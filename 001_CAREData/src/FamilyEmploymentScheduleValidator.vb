@@ -21,6 +21,7 @@ Public Class FamilyEmploymentScheduleValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FamilyEmployment) As Boolean Implements ICustomEntityValidator(Of FamilyEmployment).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         ' The date is written onto the record before the loop because ValidateLinkedRecords
         ' reads ScheduleEffectiveDate from the record, not from this validator.

@@ -23,6 +23,7 @@ Public Class FamilyEmploymentValidator
     End Sub
 
     Public Function Validate(ByRef entityToValidate As FamilyEmployment) As Boolean Implements ICustomEntityValidator(Of FamilyEmployment).Validate
+        IsValid = True
         entityRecord = entityToValidate
 
         ' Every validation runs even after one fails, so all failing fields are checked in one

@@ -83,6 +83,7 @@ Public Class FamilyFeeProjectionValidator
     End Sub
 
     Public Function Validate(ByRef contactToValidate As FamilyFeeProjectionResult) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyFeeProjectionResult).Validate
+        IsValid = True
         Me.FamilyFeeProjectionResult = contactToValidate
         For Each validation In Validations
             ' Every validation runs even after one fails, so all failing rules are reported.

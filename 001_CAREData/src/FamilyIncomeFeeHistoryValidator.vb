@@ -28,14 +28,13 @@ Public Class FamilyIncomeFeeHistoryValidator
     End Sub
 
     Public Overloads Function Validate(ByRef entityToValidate As FamilyIncomeFeeHistory) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyIncomeFeeHistory).Validate
+        IsValid = True
         Me.entityRecord = entityToValidate
 
         'Loop through the validations
         For Each validation As ModelValidation.ValidationBase In Me.Validations
             ' There is no early exit, so every validation runs even after one has failed.
             If Not validation.Validate(Me.entityRecord) Then
-                ' IsValid is never set back to True here, so one failure stays recorded for the
-                ' life of this validator.
                 Me.IsValid = False
             End If
         Next

@@ -20,9 +20,10 @@ Public Class FamilyIncomeValidator
     End Sub
 
     Public Function Validate(ByRef incomeToValidate As FamilyIncome) As Boolean Implements ICustomEntityValidator(Of FamilyIncome).Validate
+        IsValid = True
         Me.FamilyIncome = incomeToValidate
 
-        ' Every validation runs even after one fails. IsValid only ever turns False here.
+        ' Every validation runs even after one fails.
         For Each Validator In Validations
             If Not Validator.Validate(FamilyIncome) Then IsValid = False
         Next

@@ -18,6 +18,7 @@ Public Class FamilyMemberDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FamilyMember) As Boolean Implements ICustomEntityValidator(Of FamilyMember).Validate
+        IsValid = True
 
         Me.recordToValidate = recordToValidate
 

@@ -30,6 +30,7 @@ Public Class FamilyReminderValidator
 
     End Sub
     Public Function Validate(ByRef recordToValidate As FamilyReminder) As Boolean Implements ICustomEntityValidator(Of FamilyReminder).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If validation.Validate(Me.recordToValidate) = False Then
@@ -61,6 +62,7 @@ Public Class ValidateFamilyComplianceTask
 
 
     Public Function Validate(ByRef recordToValidate As FamilyReminder) As Boolean Implements ICustomEntityValidator(Of FamilyReminder).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If validation.Validate(Me.recordToValidate) = False Then

@@ -22,6 +22,7 @@ Public Class FamilyRequiredDocumentDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FamilyRequiredDocument) As Boolean Implements ICustomEntityValidator(Of FamilyRequiredDocument).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' Rules are not short-circuited. When several fail, Message keeps the text of the last

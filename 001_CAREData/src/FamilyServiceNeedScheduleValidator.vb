@@ -15,6 +15,7 @@ Public Class FamilyServiceNeedScheduleValidator
     End Sub
 
     Public Function Validate(ByRef casenoteToValidate As FamilyServiceNeedSchedule) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FamilyServiceNeedSchedule).Validate
+        IsValid = True
         Me.FamilyServiceNeedSchedule = casenoteToValidate
 
         For Each b In Validations

@@ -26,11 +26,11 @@ Public Class FamilyServiceNeedValidator
 		Validations.Add(New ValidateNotEmptyListItem("NeedStatusID", "You must select a need status."))
 	End Sub
 	Public Overloads Function Validate(ByRef needstatusToValidate As FamilyServiceNeed) As Boolean Implements ICustomEntityValidator(Of FamilyServiceNeed).Validate
+		IsValid = True
 		FamilyServiceNeed = needstatusToValidate
 		For Each v In Validations
 			' And does not short-circuit, so every validation runs and sets its own message even
-			' after one fails. IsValid is not reset, so a False result stays False on later calls
-			' to the same instance.
+			' after one fails.
 			IsValid = v.Validate(FamilyServiceNeed) And IsValid
 		Next
 		Return IsValid

@@ -25,6 +25,7 @@ Public Class FamilyStatusEntryValidator
         Validations.Add(New ValidateNotEmptyListItem("StatusID", "An status type is required."))
     End Sub
     Public Function Validate(ByRef eligibilityToValidate As FamilyStatusEntry) As Boolean Implements ICustomEntityValidator(Of FamilyStatusEntry).Validate
+        IsValid = True
         FamilyEligibliity = eligibilityToValidate
         For Each validation As ValidationBase In Validations
             If validation.Validate(FamilyEligibliity) = False Then

@@ -122,6 +122,7 @@ Public Class FamilyStatusDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FamilyStatus) As Boolean Implements ICustomEntityValidator(Of FamilyStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then

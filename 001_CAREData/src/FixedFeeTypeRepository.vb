@@ -121,6 +121,7 @@ Public Class FixedFeeTypeDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FixedFeeType) As Boolean Implements ICustomEntityValidator(Of FixedFeeType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then

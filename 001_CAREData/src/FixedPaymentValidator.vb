@@ -31,6 +31,7 @@ Public Class FixedPaymentValidator
 	End Sub
 
 	Public Function Validate(ByRef eligibilityToValidate As FixedPayment) As Boolean Implements ICustomEntityValidator(Of FixedPayment).Validate
+		IsValid = True
 
 		Me.fp = eligibilityToValidate
 

@@ -19,6 +19,7 @@ Public Class FoodProgramEligibilityStatusValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FoodProgramEligibilityStatus) As Boolean Implements ICustomEntityValidator(Of FoodProgramEligibilityStatus).Validate
+        IsValid = True
 
         entityRecord = recordToValidate
 

@@ -17,6 +17,7 @@ Public Class FoodProgramEligibilityValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FoodProgramEligibility) As Boolean Implements ICustomEntityValidator(Of FoodProgramEligibility).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         'Test all of the automated validations.

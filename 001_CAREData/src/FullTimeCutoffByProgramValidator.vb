@@ -15,6 +15,7 @@ Public Class FullTimeCutoffByProgramValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As FullTimeCutoffByProgram) As Boolean Implements ICustomEntityValidator(Of FullTimeCutoffByProgram).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         'Test all of the automated validations.

@@ -24,6 +24,7 @@ Public Class GenderValidator
     ''' registered rule requires a non-empty Name.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Gender) As Boolean Implements ICustomEntityValidator(Of Gender).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(entityRecord) Then

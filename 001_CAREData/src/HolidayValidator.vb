@@ -15,6 +15,7 @@ Public Class HolidayValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Holiday) As Boolean Implements ICustomEntityValidator(Of Holiday).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         'Test all of the automated validations.

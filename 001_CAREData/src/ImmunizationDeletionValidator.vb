@@ -18,6 +18,7 @@ Public Class ImmunizationDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Immunization) As Boolean Implements ICustomEntityValidator(Of Immunization).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation In Validations

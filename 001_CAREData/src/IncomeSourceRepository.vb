@@ -129,6 +129,7 @@ Public Class IncomeSourceDeletionValidator
     ''' Message keeps the text of the last failing validation only.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As IncomeSource) As Boolean Implements ICustomEntityValidator(Of IncomeSource).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(Me.recordToValidate) Then

@@ -18,6 +18,7 @@ Public Class IndustryTypeDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As IndustryType) As Boolean Implements ICustomEntityValidator(Of IndustryType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation In Validations

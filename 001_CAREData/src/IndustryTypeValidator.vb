@@ -17,6 +17,7 @@ Public Class IndustryTypeValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As IndustryType) As Boolean Implements ICustomEntityValidator(Of IndustryType).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every rule runs even after one fails. The result is False if any rule failed.

@@ -19,6 +19,7 @@ Public Class IntakeTransactionTypeValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As IntakeTransactionType) As Boolean Implements ICustomEntityValidator(Of IntakeTransactionType).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Each check runs even after a failure, so a record missing both fields reports both.

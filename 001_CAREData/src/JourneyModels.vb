@@ -32,6 +32,7 @@ Public Class FamilyFeeValidator
     ''' returns False if any failed.
     ''' </summary>
     Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Family).Validate
+        IsValid = True
         Family = familyToValidate
         For Each validation In Validations
             If validation.Validate(Family) = False Then
@@ -73,6 +74,7 @@ Public Class SocialWorkerValidator
     ''' Runs every validation without stopping at the first failure; returns False if any failed.
     ''' </summary>
     Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Family).Validate
+        IsValid = True
         Family = familyToValidate
         For Each validation In Validations
             If validation.Validate(Family) = False Then

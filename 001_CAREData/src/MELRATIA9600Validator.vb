@@ -22,10 +22,10 @@ Public Class MELRATIA9600Validator
 	End Sub
 
 	''' <summary>
-	''' Every rule runs even after one fails. IsValid is only ever cleared here after being set
-	''' True in the constructor.
+	''' Every rule runs even after one fails.
 	''' </summary>
 	Public Function Validate(ByRef familyToValidate As Family) As Boolean Implements ICustomEntityValidator(Of Family).Validate
+		IsValid = True
 		family = familyToValidate
 		For Each validation As ValidationBase In Validations
 			Dim obj As Object = family

@@ -18,9 +18,10 @@ Public Class MaritalStatusValidator
 
     ''' <summary>
     ''' Every rule runs, with no early exit. The constructor adds no rules, so the loop is empty and
-    ''' IsValid is returned as it stands.
+    ''' True is returned.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As MaritalStatus) As Boolean Implements ICustomEntityValidator(Of MaritalStatus).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         For Each v In Validations

@@ -28,6 +28,7 @@ Public Class PaymentMethodDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As PaymentMethod) As Boolean Implements ICustomEntityValidator(Of PaymentMethod).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations

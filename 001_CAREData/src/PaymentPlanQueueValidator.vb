@@ -13,6 +13,7 @@ Public Class PaymentPlanQueueValidator : Inherits ValidatorBase : Implements ICu
         Validations.Add(New Validations.ValidateDate("EffectiveDate", "You effective date entered is invalid."))
     End Sub
     Public Function Validate(ByRef contactToValidate As FamilyPaymentPlanQueue) As Boolean Implements ICustomEntityValidator(Of FamilyPaymentPlanQueue).Validate
+        IsValid = True
         FamilyPaymentPlan = contactToValidate
 
         Dim enumerator = Validations.GetEnumerator

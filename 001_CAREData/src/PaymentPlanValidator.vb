@@ -16,6 +16,7 @@ Public Class PaymentPlanValidator
     End Sub
 
     Public Function Validate(ByRef contactToValidate As FamilyPaymentPlan) As Boolean Implements ICustomEntityValidator(Of FamilyPaymentPlan).Validate
+        IsValid = True
         FamilyPaymentPlan = contactToValidate
         ' Every validation runs even after one fails, so one call covers all rules.
         For Each valid As ValidationBase In Validations

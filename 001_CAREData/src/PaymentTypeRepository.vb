@@ -130,6 +130,7 @@ Public Class PaymentTypeDeletionValidator
     ''' Message keeps the text of the last failing validation only.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As PaymentType) As Boolean Implements ICustomEntityValidator(Of PaymentType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(Me.recordToValidate) Then

@@ -20,6 +20,7 @@ Public Class ProgramGroupDeletionValidator
         End Sub
 
     Public Function Validate(ByRef recordToValidate As ProgramGroup) As Boolean Implements ICustomEntityValidator(Of ProgramGroup).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         ' All rules run; Message keeps the text of the last one that failed.
         For Each validation In Validations

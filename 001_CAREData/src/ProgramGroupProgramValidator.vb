@@ -18,6 +18,7 @@ Public Class ProgramGroupProgramValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProgramGroupProgram) As Boolean Implements ICustomEntityValidator(Of ProgramGroupProgram).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' With no rules, this loop never sets IsValid to False.

@@ -21,6 +21,7 @@ Public Class ProgramGroupValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProgramGroup) As Boolean Implements ICustomEntityValidator(Of ProgramGroup).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every rule runs even after one fails, and any failure makes the result False.

@@ -196,10 +196,9 @@ Public Class ProgramValidator
     ''' Every rule runs, even after one fails, so each failing rule gets evaluated.
     ''' </summary>
     Public Overloads Function Validate(ByRef recordToValidate As Program) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Program).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
         For Each v As ModelValidation.ValidationBase In Me.Validations
-            ' IsValid is only ever set to False in this loop. True is assigned once, in the
-            ' constructor.
             If Not v.Validate(Me.entityRecord) Then
                 Me.IsValid = False
             End If
@@ -288,6 +287,7 @@ Public Class ProgramDeletionValidator
     ''' rule.
     ''' </summary>
     Public Overloads Function Validate(ByRef recordToValidate As Program) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Program).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each v As ModelValidation.ValidationBase In Me.Validations
             If Not v.Validate(Me.recordToValidate) Then

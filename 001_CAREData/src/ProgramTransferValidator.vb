@@ -31,12 +31,12 @@ Public Class ProgramTransferValidator
 #Region " Methods "
 
     Public Function Validate(ByRef ProgramTransferToValidate As ProgramTransfer) As Boolean Implements ICustomEntityValidator(Of ProgramTransfer).Validate
+        IsValid = True
         'Set the local variable
         ProgramTransfer = ProgramTransferToValidate
         ' execute validations
         For Each Validation In Validations
             ' Every validation runs even after one fails, so each can record its own result.
-            ' IsValid is only set back to True in the constructor.
             If Not Validation.Validate(ProgramTransfer) Then IsValid = False
         Next
         'Return validation result

@@ -20,6 +20,7 @@ Public Class ProviderATSLoginValidator : Inherits ValidatorBase
     ''' The result is False if any rule fails.
     ''' </summary>
     Public Function Validate(ByRef ATSLoginToValidate As ProviderATSLogin) As Boolean Implements ICustomEntityValidator(Of ProviderATSLogin).Validate
+        IsValid = True
         Me.ProviderATSLogin = ATSLoginToValidate
         For Each validation In Validations
             If Not validation.Validate(Me.ProviderATSLogin) Then

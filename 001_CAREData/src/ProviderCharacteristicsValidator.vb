@@ -47,10 +47,11 @@ Public Class ProviderCharacteristicsValidator
   End Sub
 
   Public Function Validate(ByRef recordToValidate As Provider) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Provider).Validate
+    IsValid = True
 
     Me.recordToValidate = recordToValidate
 
-    ' All rules are evaluated with no short-circuit. IsValid is only ever cleared by this loop.
+    ' All rules are evaluated with no short-circuit.
     For Each v In Validations
       If Not CType(v, ModelValidation.ValidationBase).Validate(Me.recordToValidate) Then
         IsValid = False

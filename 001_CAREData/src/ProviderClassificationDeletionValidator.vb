@@ -28,6 +28,7 @@ Public Class ProviderClassificationDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderClassification) As Boolean Implements ICustomEntityValidator(Of ProviderClassification).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations

@@ -21,6 +21,7 @@ Public Class ProviderClassificationValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderClassification) As Boolean Implements ICustomEntityValidator(Of ProviderClassification).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every check runs even after one fails. Any single failure sets IsValid to False.

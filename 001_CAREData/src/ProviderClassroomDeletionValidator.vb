@@ -22,10 +22,10 @@ Public Class ProviderClassroomDeletionValidator
     End Sub
 
     ''' <summary>
-    ''' Every rule runs, and Message keeps the text of the last rule that failed. IsValid is
-    ''' only ever set to False here, so a failure stays on this instance for later calls.
+    ''' Every rule runs, and Message keeps the text of the last rule that failed.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Classroom) As Boolean Implements ICustomEntityValidator(Of Classroom).Validate
+        IsValid = True
 
         Me.recordToValidate = recordToValidate
 

@@ -11,7 +11,6 @@ Public Class ProviderClassroomLogNoteValidator
     Private LogNote As ClassroomLogNote
 
     Sub New(ByRef repository As ProviderClassroomLogNoteRepository)
-        ' IsValid is never reset to True, so a failure lasts for this instance's lifetime.
         IsValid = True
         Validations = New List(Of ValidationBase)
         Me.repository = repository
@@ -23,6 +22,7 @@ Public Class ProviderClassroomLogNoteValidator
     End Sub
 
     Public Function Validate(ByRef eligibilityToValidate As ClassroomLogNote) As Boolean Implements ICustomEntityValidator(Of ClassroomLogNote).Validate
+        IsValid = True
 
         LogNote = eligibilityToValidate
 

@@ -32,10 +32,10 @@ Public Class ProviderClassroomTeacherValidator
     End Sub
 
     ''' <summary>
-    ''' Every rule runs even after a failure, so each bad field reports its message. IsValid is
-    ''' only set to False here, never back to True.
+    ''' Every rule runs even after a failure, so each bad field reports its message.
     ''' </summary>
     Public Function Validate(ByRef eligibilityToValidate As ClassroomTeacher) As Boolean Implements ICustomEntityValidator(Of ClassroomTeacher).Validate
+        IsValid = True
 
         Classroom = eligibilityToValidate
 

@@ -10,8 +10,6 @@ Public Class ProviderClassroomValidator
     Private Classroom As Classroom
 
     Sub New(ByRef repository As ProviderClassroomRepository)
-        ' IsValid starts True only here, and Validate can only set it False. After one failed
-        ' call, every later call on this instance also returns False.
         IsValid = True
         Validations = New List(Of ValidationBase)
         Me.repository = repository
@@ -27,6 +25,7 @@ Public Class ProviderClassroomValidator
     End Sub
 
     Public Function Validate(ByRef classroomToValidate As Classroom) As Boolean Implements ICustomEntityValidator(Of Classroom).Validate
+        IsValid = True
 
         Classroom = classroomToValidate
 

@@ -78,6 +78,7 @@ Public Class ProviderComplianceTaskValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderComplianceTask) As Boolean Implements ICustomEntityValidator(Of ProviderComplianceTask).Validate
+        IsValid = True
         ProviderStatusEntry = recordToValidate
 
         For Each Validation In Validations

@@ -132,6 +132,7 @@ Public Class ProviderContactValidator
     End Sub
 
     Public Function Validate(ByRef contactToValidate As ProviderContact) As Boolean Implements ICustomEntityValidator(Of ProviderContact).Validate
+        IsValid = True
         ProviderContact = contactToValidate
 
         ' Every rule runs with no early exit, so all failure messages are gathered in one

@@ -28,6 +28,7 @@ Public Class ProviderDeletionValidator
   End Sub
 
   Public Function Validate(ByRef recordToValidate As Provider) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Provider).Validate
+    IsValid = True
 
     Me.recordToValidate = recordToValidate
 

@@ -18,6 +18,7 @@ Public Class ProviderDirectDepositNotificationValidator
     End Sub
 
     Public Function Validate(ByRef needstatusToValidate As ProviderDirectDepositNotification) As Boolean Implements ICustomEntityValidator(Of ProviderDirectDepositNotification).Validate
+        IsValid = True
         Me.ProviderDirectDepositNotification = needstatusToValidate
 
         For Each v In Me.Validations

@@ -195,10 +195,10 @@ Public Class ProviderDocumentValidator
 
 
     ''' <summary>
-    ''' Runs every validation without stopping early. IsValid is set True only in the constructor,
-    ''' so after one failure later calls on this instance also return False.
+    ''' Runs every validation without stopping early.
     ''' </summary>
     Public Function Validate(ByRef entityToValidate As ProviderDocument) As Boolean Implements ICustomEntityValidator(Of ProviderDocument).Validate
+        IsValid = True
         Me.ProviderDocument = entityToValidate
         For Each revision As ValidationBase In Validations
             If Not revision.Validate(Me.ProviderDocument) Then IsValid = False

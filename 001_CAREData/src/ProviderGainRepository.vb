@@ -72,10 +72,10 @@ Public Class ProviderGainValidator
     End Sub
 
     ''' <summary>
-    ''' Runs every check. IsValid is reset only in the constructor, so a failure stays for the life
-    ''' of this validator.
+    ''' Runs every check.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As ProviderGAIN) As Boolean Implements ICustomEntityValidator(Of ProviderGAIN).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each revision As ValidationBase In Validations
             If Not revision.Validate(entityRecord) Then IsValid = False

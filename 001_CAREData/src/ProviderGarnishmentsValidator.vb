@@ -30,6 +30,7 @@ Public Class ProviderGarnishmentsValidator
    End Sub
 
    Public Function Validate(ByRef recordToValidate As ProviderGarnishment) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderGarnishment).Validate
+      IsValid = True
 
       entityRecord = recordToValidate
 
@@ -40,7 +41,6 @@ Public Class ProviderGarnishmentsValidator
          End If
       Next
 
-      ' Validate only ever sets IsValid to False, never back to True.
       Return Me.IsValid
 
    End Function

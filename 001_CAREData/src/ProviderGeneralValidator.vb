@@ -54,6 +54,7 @@ Public Class ProviderGeneralValidator
   End Sub
 
   Public Function Validate(ByRef recordToValidate As Provider) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Provider).Validate
+    IsValid = True
 
     Me.recordToValidate = recordToValidate
 

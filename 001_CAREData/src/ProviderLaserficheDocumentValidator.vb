@@ -25,6 +25,7 @@ Public Class ProviderLaserficheDocumentValidator : Inherits ValidatorBase
     End Sub
 
     Public Function Validate(ByRef entityToValidate As ProviderDocument) As Boolean Implements ICustomEntityValidator(Of ProviderDocument).Validate
+        IsValid = True
         Me.ProviderDocument = entityToValidate
         ' There is no early exit, so every rule runs on each call.
         For Each validation In Validations

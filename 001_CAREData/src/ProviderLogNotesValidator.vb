@@ -19,6 +19,7 @@ Public Class ProviderLogNotesValidator
    End Sub
 
    Public Function Validate(ByRef recordToValidate As ProviderLog) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderLog).Validate
+      IsValid = True
 
       Me.recordToValidate = recordToValidate
 

@@ -18,10 +18,10 @@ Public Class ProviderNOATemplateValidator
 
 
     ''' <summary>
-    ''' With an empty rule list the loop does nothing, and IsValid is returned unchanged: True
-    ''' unless it was set False elsewhere.
+    ''' With an empty rule list the loop does nothing, and True is returned.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As ProviderNOATemplate) As Boolean Implements ICustomEntityValidator(Of ProviderNOATemplate).Validate
+        IsValid = True
 
         Me.entityRecord = recordToValidate
 

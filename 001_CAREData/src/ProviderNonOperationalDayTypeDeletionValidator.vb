@@ -17,6 +17,7 @@ Public Class ProviderNonOperationalDayTypeDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderNonOperationalDayType) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderNonOperationalDayType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation In Validations

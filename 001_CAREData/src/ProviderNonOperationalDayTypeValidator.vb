@@ -19,6 +19,7 @@ Public Class ProviderNonOperationalDayTypeValidator
     Private entityRecord As ProviderNonOperationalDayType ' <<-- this is a record for multi-record validation 
 
     Public Function Validate(ByRef recordToValidate As ProviderNonOperationalDayType) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderNonOperationalDayType).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then

@@ -70,6 +70,7 @@ Public Class ProviderPaymentAlertValidator
     End Sub
 
     Public Function Validate(ByRef needstatusToValidate As ProviderPaymentAlert) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderPaymentAlert).Validate
+        IsValid = True
         Me.ProviderPaymentAlert = needstatusToValidate
 
 
@@ -80,8 +81,6 @@ Public Class ProviderPaymentAlertValidator
             End If
 
         Next
-        ' IsValid is set to True only in the constructor. Once a validation fails, later calls on
-        ' this validator keep returning False.
         Return Me.IsValid
     End Function
 

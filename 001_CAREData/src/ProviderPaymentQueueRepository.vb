@@ -203,13 +203,12 @@ Public Class ProviderPaymentQueueRepository
         End Sub
 
         Public Function Validate(ByRef familyToValidate As ProviderPaymentQueueItem) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ProviderPaymentQueueItem).Validate
+            IsValid = True
             ' Family keeps the last item passed in.
             Family = familyToValidate
             For Each validation As ModelValidation.ValidationBase In Validations
                 If Not validation.Validate(Family) Then
-                    ' IsValid is set to True only in the constructor and never reset here. After
-                    ' one failing call, this instance returns False for every later call. The loop
-                    ' does not stop at the first failure, so every validation runs.
+                    ' The loop does not stop at the first failure, so every validation runs.
                     IsValid = False
                 End If
             Next

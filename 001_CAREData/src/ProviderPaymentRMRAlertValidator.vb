@@ -15,6 +15,7 @@ Public Class ProviderPaymentRMRAlertValidator
     End Sub
 
     Public Function Validate(ByRef needstatusToValidate As ProviderPaymentRMRAlert) As Boolean Implements ICustomEntityValidator(Of ProviderPaymentRMRAlert).Validate
+        IsValid = True
         Me.ProviderPaymentRMRAlert = needstatusToValidate
 
         For Each v In Me.Validations

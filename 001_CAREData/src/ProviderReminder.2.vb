@@ -270,6 +270,7 @@ Public Class ProviderReminderValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderReminder) As Boolean Implements ICustomEntityValidator(Of ProviderReminder).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each Validation In Validations
@@ -300,6 +301,7 @@ Public Class ValidateProviderComplianceTask
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderReminder) As Boolean Implements ICustomEntityValidator(Of ProviderReminder).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each Validation In Validations

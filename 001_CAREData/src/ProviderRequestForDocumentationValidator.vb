@@ -35,6 +35,7 @@ Public Class ProviderRequestForDocumentationValidator
 #Region "Validate"
 
     Public Overloads Function Validate(ByRef requestToValidate As ProviderRequestForDocumentation) As Boolean Implements ICustomEntityValidator(Of ProviderRequestForDocumentation).Validate
+        IsValid = True
 
         Me.ProviderRequestForDocumentation = requestToValidate
 

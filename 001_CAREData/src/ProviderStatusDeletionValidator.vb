@@ -19,6 +19,7 @@ Public Class ProviderStatusDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderStatus) As Boolean Implements ICustomEntityValidator(Of ProviderStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         ' All rules run; Message keeps the text of the last one that failed.
         For Each validation In Validations

@@ -41,6 +41,7 @@ Public Class ProviderStatusEntryValidator
 #Region "Validate Method"
 
     Public Overloads Function Validate(ByRef entityToValidate As ProviderStatusEntry) As Boolean Implements ICustomEntityValidator(Of ProviderStatusEntry).Validate
+        IsValid = True
 
         Me.ProviderStatusEntry = entityToValidate
 

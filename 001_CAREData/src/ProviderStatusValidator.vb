@@ -20,6 +20,7 @@ Public Class ProviderStatusValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ProviderStatus) As Boolean Implements ICustomEntityValidator(Of ProviderStatus).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every rule runs even after one fails, and any failure makes the result False.

@@ -35,6 +35,7 @@ Public Class ProviderTrustlineValidator
   End Sub
 
   Public Function Validate(ByRef recordToValidate As Provider) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Provider).Validate
+    IsValid = True
 
     Me.recordToValidate = recordToValidate
 

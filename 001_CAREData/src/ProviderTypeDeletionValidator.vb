@@ -26,6 +26,7 @@ Public Class ProviderTypeDeletionValidator
 
     End Sub
     Public Function Validate(ByRef recordToValidate As ProviderType) As Boolean Implements ICustomEntityValidator(Of ProviderType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
 

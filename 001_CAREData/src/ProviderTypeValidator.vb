@@ -22,6 +22,7 @@ Public Class ProviderTypeValidator
 
     End Sub
     Public Function Validate(ByRef recordToValidate As ProviderType) As Boolean Implements ICustomEntityValidator(Of ProviderType).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' All rules run, so an entry missing both name and code fails on both, not just the first.

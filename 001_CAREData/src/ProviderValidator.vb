@@ -37,11 +37,10 @@ Public Class ProviderValidator
   End Sub
 
   Public Function Validate(ByRef recordToValidate As Provider) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Provider).Validate
+    IsValid = True
 
     Me.recordToValidate = recordToValidate
 
-    ' This loop only ever sets IsValid to False. It never sets it back to True, so a failure from
-    ' an earlier call on the same instance carries over.
     For Each v In Validations
       If Not CType(v, ModelValidation.ValidationBase).Validate(Me.recordToValidate) Then
         IsValid = False

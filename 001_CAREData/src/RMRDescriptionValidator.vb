@@ -18,9 +18,9 @@ Public Class RMRDescriptionValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As RMRDescription) As Boolean Implements ICustomEntityValidator(Of RMRDescription).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
-        ' The loop can only clear IsValid, never set it.
         For Each Validation In Validations
             If Not Validation.Validate(entityRecord) Then IsValid = False
         Next

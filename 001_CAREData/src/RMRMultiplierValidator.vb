@@ -19,11 +19,11 @@ Public Class RMRMultiplierValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As RMRMultiplier) As Boolean Implements ICustomEntityValidator(Of RMRMultiplier).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
         For Each validation As ValidationBase In Me.Validations
-            ' Every check runs even after one fails. Once IsValid is False, Validate never resets
-            ' it.
+            ' Every check runs even after one fails.
             If Not validation.Validate(Me.entityRecord) Then
                 Me.IsValid = False
             End If

@@ -28,6 +28,7 @@ Public Class RaceDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As Race) As Boolean Implements ICustomEntityValidator(Of Race).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Validations

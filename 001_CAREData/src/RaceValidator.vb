@@ -21,6 +21,7 @@ Public Class RaceValidator
 
 
     Public Function Validate(ByRef recordToValidate As Race) As Boolean Implements ICustomEntityValidator(Of Race).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every check runs even after one fails. Any single failure sets IsValid to False.

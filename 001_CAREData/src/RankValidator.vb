@@ -21,10 +21,10 @@ Public Class RankValidator
 
 
     ''' <summary>
-    ''' Every rule runs even after a failure. IsValid only moves to False here and is set True only
-    ''' in the constructor.
+    ''' Every rule runs even after a failure.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Rank) As Boolean Implements ICustomEntityValidator(Of Rank).Validate
+        IsValid = True
 
         Me.entityRecord = recordToValidate
 

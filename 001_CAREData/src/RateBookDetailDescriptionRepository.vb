@@ -99,6 +99,7 @@ Public Class RateBookDetailDescriptionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As RateBookDetailDescription) As Boolean Implements ICustomEntityValidator(Of RateBookDetailDescription).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every validation runs even after one fails, so all failures are recorded.
@@ -134,6 +135,7 @@ Public Class RateBookDetailDescriptionDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As RateBookDetailDescription) As Boolean Implements ICustomEntityValidator(Of RateBookDetailDescription).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' When more than one validation fails, Message keeps only the last failure's text.

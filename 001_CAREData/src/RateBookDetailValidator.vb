@@ -16,6 +16,7 @@ Public Class RateBookDetailValidator
        Private entityRecord As RateBookDetail ' <<-- this is a record for multi-record validation
 
        Public Function Validate(ByRef recordToValidate As RateBookDetail) As Boolean Implements ModelValidation.ICustomEntityValidator(Of RateBookDetail).Validate
+           IsValid = True
            entityRecord = recordToValidate
            For Each validation In Validations
                If Not validation.Validate(entityRecord) Then

@@ -22,10 +22,10 @@ Public Class RateBookValidator
     End Sub
 
     ''' <summary>
-    ''' IsValid is set True only in the constructor, and this loop only ever sets it False. Every
-    ''' rule runs even after one fails.
+    ''' Every rule runs even after one fails.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As RateBook) As Boolean Implements ICustomEntityValidator(Of RateBook).Validate
+        IsValid = True
 
         Me.entityRecord = recordToValidate
 

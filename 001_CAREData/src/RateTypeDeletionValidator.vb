@@ -27,6 +27,7 @@ Public Class RateTypeDeletionValidator
 
     End Sub
     Public Function Validate(ByRef recordToValidate As RateType) As Boolean Implements ICustomEntityValidator(Of RateType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
 

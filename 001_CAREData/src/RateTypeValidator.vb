@@ -25,6 +25,7 @@ Public Class RateTypeValidator
     ''' Every rule runs even after one fails. Returns False if any rule fails.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As RateType) As Boolean Implements ICustomEntityValidator(Of RateType).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         For Each Validation In Validations

@@ -159,6 +159,7 @@ Public Class RegionalMarketRateValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As RegionalMarketRate) As Boolean Implements ICustomEntityValidator(Of RegionalMarketRate).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each valObj In Validations
             If Not valObj.Validate(entityRecord) Then

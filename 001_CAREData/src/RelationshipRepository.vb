@@ -67,10 +67,10 @@ Public Class RelationshipValidator
     End Sub
 
     ''' <summary>
-    ''' Every check runs, even after one fails. IsValid is only ever set to False here, so a single
-    ''' failing check makes the result False.
+    ''' Every check runs, even after one fails. A single failing check makes the result False.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As CAREData.Relationship) As Boolean Implements ICustomEntityValidator(Of CAREData.Relationship).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each vb As ModelValidation.ValidationBase In Me.Validations
             If Not vb.Validate(entityRecord) Then

@@ -16,6 +16,7 @@ Public Class SMSTemplateValidator : Inherits ValidatorBase : Implements ICustomE
 
   End Sub
   Public Function Validate(ByRef recordToValidate As SMSTemplate) As Boolean Implements ICustomEntityValidator(Of SMSTemplate).Validate
+    IsValid = True
     entityRecord = recordToValidate
     ' Every validation runs even after one fails, instead of stopping at the first failure.
     For Each validation In Validations

@@ -19,9 +19,9 @@ Public Class ScheduleComplianceTaskValidator : Inherits ValidatorBase
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ScheduleComplianceTask) As Boolean Implements ICustomEntityValidator(Of ScheduleComplianceTask).Validate
+        IsValid = True
         Me.ScheduleStatusEntry = recordToValidate
-        ' All checks run on every call. IsValid is never set back to True, so a failure sticks for
-        ' the life of this instance.
+        ' All checks run on every call.
         For Each _validation In Validations
             'Cast record to appropriate type before passing to validations
 

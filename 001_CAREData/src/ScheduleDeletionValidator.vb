@@ -90,10 +90,10 @@ Public Class ScheduleDeletionValidator
     End Sub
 
     ''' <summary>
-    ''' Runs every validation, and the last failure sets Message. IsValid is set True only in the
-    ''' constructor, so one failure stays in effect for later calls on the same instance.
+    ''' Runs every validation, and the last failure sets Message.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Schedule) As Boolean Implements ICustomEntityValidator(Of Schedule).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation In MyBase.Validations

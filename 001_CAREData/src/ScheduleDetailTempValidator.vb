@@ -39,11 +39,8 @@ Public Class ScheduleDetailTempValidator
 
     End Sub
 
-    ''' <summary>
-    ''' IsValid is set to True only in the constructor. Once a check fails, this instance keeps
-    ''' returning False on later calls.
-    ''' </summary>
     Public Function Validate(ByRef entityToValidate As ScheduleDetailTemp) As Boolean Implements ICustomEntityValidator(Of ScheduleDetailTemp).Validate
+        IsValid = True
         scheduleDetail = entityToValidate
 
         For Each validation As ValidationBase In Validations

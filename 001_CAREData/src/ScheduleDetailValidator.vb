@@ -28,6 +28,7 @@ Public Class ScheduleDetailValidator
     End Sub
 
     Public Function Validate(ByRef Entity As Schedule) As Boolean Implements ICustomEntityValidator(Of Schedule).Validate
+        IsValid = True
         ' scheduleData must be loaded before the loop, because ValidateFTPT reads PrivateFullFee
         ' from it.
         scheduleData = getScheduleData(Entity.ID)

@@ -9,7 +9,7 @@ Public Class ScheduleFixedFeeValidator
     Public Sub New(ByRef repository As ScheduleFixedFeeRepository,
                    ByRef repository2 As ScheduleRepository)
 
-        ' IsValid starts True here, and Validate only ever sets it False.
+        ' IsValid starts True here.
         Me.IsValid = True
         Me.Validations = New List(Of ModelValidation.ValidationBase)
         Me.repository = repository
@@ -27,6 +27,7 @@ Public Class ScheduleFixedFeeValidator
     End Sub
 
     Public Function Validate(ByRef entityToValidate As ScheduleFixedFee) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ScheduleFixedFee).Validate
+        IsValid = True
         Me.ScheduleFixedFee = entityToValidate
         For Each validation As ModelValidation.ValidationBase In Me.Validations
             ' Every rule runs even after one fails, so all failing fields get their messages in

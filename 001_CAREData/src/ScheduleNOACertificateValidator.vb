@@ -23,6 +23,7 @@ Public Class ScheduleNOACertificateValidator
     Private certificate As Certificate
 
     Public Function Validate(ByRef entityToValidate As Certificate) As Boolean Implements ICustomEntityValidator(Of Certificate).Validate
+        IsValid = True
 
         Me.certificate = entityToValidate
 

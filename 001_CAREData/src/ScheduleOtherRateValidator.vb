@@ -30,6 +30,7 @@ Public Class ScheduleOtherRateValidator
     Private ScheduleOtherRate As ScheduleOtherRate
 
     Public Function Validate(ByRef eligibilityToValidate As ScheduleOtherRate) As Boolean Implements ICustomEntityValidator(Of ScheduleOtherRate).Validate
+        IsValid = True
 
         Me.ScheduleOtherRate = eligibilityToValidate
 

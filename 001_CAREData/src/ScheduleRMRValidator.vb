@@ -78,10 +78,10 @@ Public Class ScheduleRMRValidator
     End Sub
 
     ''' <summary>
-    ''' Runs every validation, and the last failure sets Message. A failure is not cleared for later
-    ''' calls on the same instance.
+    ''' Runs every validation, and the last failure sets Message.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As Schedule) As Boolean Implements ICustomEntityValidator(Of Schedule).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation In MyBase.Validations

@@ -27,6 +27,7 @@ Public Class ScheduleStatusDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ScheduleStatus) As Boolean Implements ICustomEntityValidator(Of ScheduleStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         With Me.recordToValidate
 

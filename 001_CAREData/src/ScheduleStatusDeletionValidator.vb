@@ -54,6 +54,7 @@ Public Class ScheduleStatusDeletionValidator
     Private repository As ScheduleStatusRepository
     Private recordToValidate As ScheduleStatus
     Public Function Validate(ByRef recordToValidate As ScheduleStatus) As Boolean Implements ICustomEntityValidator(Of ScheduleStatus).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         ' Every check runs. Message keeps the text of the last failing check.

@@ -19,6 +19,7 @@ Public Class ScheduleStatusValidator
 
     Private entityRecord As ScheduleStatus
     Public Function Validate(ByRef recordToValidate As ScheduleStatus) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ScheduleStatus).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every check runs even after one fails. One failure makes the result False.

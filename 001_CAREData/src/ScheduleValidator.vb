@@ -62,6 +62,7 @@ Public Class ScheduleValidator
     End Sub
 
     Public Function Validate(ByRef entityToValidate As Schedule) As Boolean Implements ModelValidation.ICustomEntityValidator(Of Schedule).Validate
+        IsValid = True
         Me.scheduleEntity = entityToValidate
 
         ' Every validation runs even after an earlier one fails, so each failing field gets its

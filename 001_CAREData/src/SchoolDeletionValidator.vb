@@ -20,6 +20,7 @@ Public Class SchoolDeletionValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As School) As Boolean Implements ICustomEntityValidator(Of School).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each Validation In Validations

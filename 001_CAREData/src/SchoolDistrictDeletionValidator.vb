@@ -22,6 +22,7 @@ Public Class SchoolDistrictDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As SchoolDistrict) As Boolean Implements ICustomEntityValidator(Of SchoolDistrict).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
         For Each validation As ValidationBase In Me.Validations

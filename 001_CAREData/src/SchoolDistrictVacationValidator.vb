@@ -23,6 +23,7 @@ Public Class SchoolDistrictVacationValidator
 	End Sub
 
 	Public Function Validate(ByRef recordToValidate As SchoolDistrictVacation) As Boolean Implements ICustomEntityValidator(Of SchoolDistrictVacation).Validate
+		IsValid = True
 		entityRecord = recordToValidate
 
 		' Every rule runs even after one fails, so each one is evaluated in a single pass.

@@ -17,10 +17,10 @@ Public Class SchoolDistrictValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As SchoolDistrict) As Boolean Implements ICustomEntityValidator(Of SchoolDistrict).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
 
-        ' Every check runs even after an earlier one fails. Nothing here sets IsValid back to
-        ' True, so a single failure keeps this instance invalid.
+        ' Every check runs even after an earlier one fails.
         For Each validation As ValidationBase In Me.Validations
             If Not validation.Validate(Me.entityRecord) Then
                 Me.IsValid = False

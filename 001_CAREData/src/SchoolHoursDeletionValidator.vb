@@ -24,10 +24,10 @@ Public Class SchoolHoursDeletionValidator
     End Sub
 
     ''' <summary>
-    ''' Message holds the message of the last validation that failed. IsValid starts True because
-    ''' Delete creates a new instance each time.
+    ''' Message holds the message of the last validation that failed.
     ''' </summary>
     Function Validate(ByRef recordToValidate As SchoolHour) As Boolean Implements ICustomEntityValidator(Of SchoolHour).Validate
+        IsValid = True
 
         Me.recordToValidate = recordToValidate
 

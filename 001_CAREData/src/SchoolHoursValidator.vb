@@ -21,17 +21,16 @@ Public Class SchoolHoursValidator
 
     ''' <summary>
     ''' Runs every validation without stopping at the first failure. With no validations it returns
-    ''' the current IsValid.
+    ''' True.
     ''' </summary>
     Function Validate(ByRef recordToValidate As SchoolHour) As Boolean Implements ICustomEntityValidator(Of SchoolHour).Validate
+        IsValid = True
 
         entityRecord = recordToValidate
 
         For Each item As ValidationBase In Me.Validations
 
             If Not item.Validate(entityRecord) Then
-                ' IsValid is never set back to True here, so one failure makes later calls on this
-                ' instance return False as well.
                 Me.IsValid = False
 
             End If

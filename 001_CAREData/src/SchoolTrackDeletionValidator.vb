@@ -12,7 +12,6 @@ Public Class SchoolTrackDeletionValidator
 
 #Region "Setup"
     Public Sub New(ByRef repository As SchoolTrackRepository)
-        ' IsValid is never reset after a failure, so each delete needs a fresh instance.
         IsValid = True
         Validations = New List(Of ModelValidation.ValidationBase)
         Me.repository = repository
@@ -22,6 +21,7 @@ Public Class SchoolTrackDeletionValidator
     End Sub
 #End Region
     Public Function Validate(ByRef recordToValidate As SchoolTrack) As Boolean Implements ModelValidation.ICustomEntityValidator(Of SchoolTrack).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation In Validations
             Dim v = validation

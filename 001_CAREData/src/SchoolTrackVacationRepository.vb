@@ -130,6 +130,7 @@ Public Class SchoolTrackVacationValidator
         Validations.Add(New ValidateDateRangeOverlap("StartDate", "StopDate", "", Me.repository))
     End Sub
     Public Function Validate(ByRef recordToValidate As SchoolTrackVacation) As Boolean Implements ICustomEntityValidator(Of SchoolTrackVacation).Validate
+        IsValid = True
         entityRecord = recordToValidate
         ' A failed validation does not stop the loop, so the later checks still run.
         For Each validation As ValidationBase In Validations
@@ -185,6 +186,7 @@ Public Class SchoolTrackVacationDeletionValidator
         Validations.Add(New ValidateLinkedRecords("SchoolTrackVacationID", Me.repository))
     End Sub
     Public Function Validate(ByRef recordToValidate As SchoolTrackVacation) As Boolean Implements ICustomEntityValidator(Of SchoolTrackVacation).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each validation As ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then

@@ -23,6 +23,7 @@ Public Class SchoolTrackVacationTemplateDeletionValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As SchoolTrackVacationTemplate) As Boolean Implements ICustomEntityValidator(Of SchoolTrackVacationTemplate).Validate
+        IsValid = True
 
         Me.recordToValidate = recordToValidate
 

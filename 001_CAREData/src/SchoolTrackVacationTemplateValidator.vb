@@ -32,6 +32,7 @@ Public Class SchoolTrackVacationTemplateValidator
     ''' Every rule runs even after an earlier one fails.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As SchoolTrackVacationTemplate) As Boolean Implements ICustomEntityValidator(Of SchoolTrackVacationTemplate).Validate
+        IsValid = True
 
         ' Store the record to validate into an entity variable.
         entityRecord = recordToValidate

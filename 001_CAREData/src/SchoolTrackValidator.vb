@@ -19,11 +19,10 @@ Public Class SchoolTrackValidator
     End Sub
 #End Region
     Public Function Validate(ByRef recordToValidate As SchoolTrack) As Boolean Implements ModelValidation.ICustomEntityValidator(Of SchoolTrack).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then
-                ' IsValid is never reset to True, so after one failure this instance keeps
-                ' returning False.
                 IsValid = False
             End If
         Next

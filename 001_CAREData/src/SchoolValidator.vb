@@ -21,6 +21,7 @@ Public Class SchoolValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As School) As Boolean Implements ICustomEntityValidator(Of School).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Every check runs even after one fails, so each failing field can report its own message.

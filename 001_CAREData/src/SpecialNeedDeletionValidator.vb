@@ -48,6 +48,7 @@ Public Class SpecialNeedDeletionValidator
     End Sub
 #Region "Public Methods"
     Public Overloads Function Validate(ByRef recordToValidate As SpecialNeed) As Boolean Implements ICustomEntityValidator(Of SpecialNeed).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         Dim Result As Boolean
 

@@ -17,6 +17,7 @@ Public Class SpecialNeedValidator
     End Sub
 #Region "Public Methods"
     Public Overloads Function Validate(ByRef recordToValidate As SpecialNeed) As Boolean Implements ICustomEntityValidator(Of SpecialNeed).Validate
+        IsValid = True
         entityRecord = recordToValidate
         Dim Result As Boolean
 

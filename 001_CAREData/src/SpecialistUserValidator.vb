@@ -17,6 +17,7 @@ Public Class SpecialistUserValidator
     End Sub
 #Region "Public Methods"
     Public Overloads Function Validate(ByRef recordToValidate As SpecialistUser) As Boolean Implements ICustomEntityValidator(Of SpecialistUser).Validate
+        IsValid = True
         entityRecord = recordToValidate
         Dim Result As Boolean
 

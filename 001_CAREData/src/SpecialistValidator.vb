@@ -18,6 +18,7 @@ Public Class SpecialistValidator
     End Sub
 #Region "Public Methods"
     Public Overloads Function Validate(ByRef recordToValidate As Specialist) As Boolean Implements ICustomEntityValidator(Of Specialist).Validate
+        IsValid = True
         entityRecord = recordToValidate
         Dim Result As Boolean
 

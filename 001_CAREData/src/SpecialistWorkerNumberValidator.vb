@@ -19,6 +19,7 @@ Public Class SpecialistWorkerNumberValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As SpecialistWorkerNumber) As Boolean Implements ICustomEntityValidator(Of SpecialistWorkerNumber).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' Both date checks always run, so both messages can be reported together.

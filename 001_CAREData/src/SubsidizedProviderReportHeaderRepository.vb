@@ -83,6 +83,7 @@ Public Class SubsidizedProviderHeaderValidator
     End Sub
 
     Public Function Validate(ByRef eligibilityToValidate As SubsidizedProviderReportHeader) As Boolean Implements ModelValidation.ICustomEntityValidator(Of SubsidizedProviderReportHeader).Validate
+        IsValid = True
         entityRecord = eligibilityToValidate
         For Each validation In Validations
             If Not validation.Validate(entityRecord) Then

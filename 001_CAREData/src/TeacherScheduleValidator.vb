@@ -20,10 +20,10 @@ Public Class TeacherScheduleValidator
     End Sub
 
     ''' <summary>
-    ''' IsValid is only set to False here, and the schedule repository keeps this one instance
-    ''' as its PrimaryValidator.
+    ''' The schedule repository keeps this one instance as its PrimaryValidator.
     ''' </summary>
     Public Function Validate(ByRef recordToValidate As TeacherSchedule) As Boolean Implements ICustomEntityValidator(Of TeacherSchedule).Validate
+        IsValid = True
         record = recordToValidate
 
         For Each validation As ValidationBase In Validations

@@ -105,6 +105,7 @@ Public Class SchoolTrackTemplateValidator
 	End Sub
 
 	Public Function Validate(ByRef recordToValidate As SchoolTrackTemplate) As Boolean Implements ICustomEntityValidator(Of SchoolTrackTemplate).Validate
+		IsValid = True
 		entityRecord = recordToValidate
 		For Each v In Validations
 			If Not v.Validate(entityRecord) Then IsValid = False
@@ -133,6 +134,7 @@ Public Class DeletionValidator
 	End Sub
 
 	Public Function Validate(ByRef recordToValidate As SchoolTrackTemplate) As Boolean Implements ICustomEntityValidator(Of SchoolTrackTemplate).Validate
+		IsValid = True
 		Me.recordToValidate = recordToValidate
 		For Each v In Validations
 			If Not v.Validate(Me.recordToValidate) Then

@@ -98,6 +98,7 @@ Public Class TerminationReasonValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As CAREData.TerminationReason) As Boolean Implements ICustomEntityValidator(Of CAREData.TerminationReason).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each vb As ModelValidation.ValidationBase In Me.Validations
             If Not vb.Validate(entityRecord) Then
@@ -131,6 +132,7 @@ Public Class TerminationReasonDeletionValidator
         Me.Validations.Add(New ValidateLinkedRecords("TerminationReasonID", Me.repository))
     End Sub
     Public Function Validate(ByRef recordToValidate As TerminationReason) As Boolean Implements ICustomEntityValidator(Of TerminationReason).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each vb As ValidationBase In Me.Validations
             If Not vb.Validate(Me.recordToValidate) Then

@@ -90,6 +90,7 @@ Public Class TransactionTypeValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As CAREData.TransactionType) As Boolean Implements ICustomEntityValidator(Of CAREData.TransactionType).Validate
+        IsValid = True
         entityRecord = recordToValidate
         For Each vb As ModelValidation.ValidationBase In Me.Validations
             If Not vb.Validate(entityRecord) Then
@@ -122,6 +123,7 @@ Public Class TransactionTypeDeletionValidator
         Me.Validations.Add(New ValidateLinkedRecords("TransactionTypeID", Me.repository))
     End Sub
     Public Function Validate(ByRef recordToValidate As TransactionType) As Boolean Implements ICustomEntityValidator(Of TransactionType).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each vb As ValidationBase In Me.Validations
             If Not vb.Validate(Me.recordToValidate) Then

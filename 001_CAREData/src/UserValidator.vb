@@ -15,10 +15,10 @@ Public Class UserValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As User) As Boolean Implements ModelValidation.ICustomEntityValidator(Of User).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
 
-        ' All checks run even after one fails. IsValid is set True only in the constructor, so
-        ' once a record fails, later calls on this instance also return False.
+        ' All checks run even after one fails.
         For Each validation As ModelValidation.ValidationBase In Validations
             If Not validation.Validate(Me.recordToValidate) Then
                 IsValid = False

@@ -20,9 +20,9 @@ Public Class ValidateComplianceTask : Inherits ModelValidation.ValidatorBase
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ScheduleCompliance) As Boolean Implements ModelValidation.ICustomEntityValidator(Of ScheduleCompliance).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
-        ' All checks run even after one fails. IsValid is never set back to True here, so once a
-        ' check fails it stays False on this instance.
+        ' All checks run even after one fails.
         For Each validation In Validations
             If Not validation.Validate(Me.recordToValidate) Then
                 Message = validation.Message

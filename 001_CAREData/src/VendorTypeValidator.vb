@@ -20,6 +20,7 @@ Public Class VendorTypeValidator
     End Sub
 
     Function Validate(ByRef recordToValidate As VendorType) As Boolean Implements ICustomEntityValidator(Of VendorType).Validate
+        IsValid = True
         entityRecord = recordToValidate
 
         ' All three checks run even after a failure, so every missing field is reported at once.

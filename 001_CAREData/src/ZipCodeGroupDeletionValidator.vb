@@ -23,6 +23,7 @@ Public Class ZipCodeGroupDeletionValidator
 
 
     Public Function Validate(ByRef recordToValidate As ZipcodeGroup) As Boolean Implements ICustomEntityValidator(Of ZipcodeGroup).Validate
+        IsValid = True
         Me.recordToValidate = recordToValidate
         For Each thisValidation In Me.Validations
             If Not thisValidation.Validate(Me.recordToValidate) Then

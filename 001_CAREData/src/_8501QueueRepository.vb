@@ -113,6 +113,7 @@ Public Class FENVARIO8501QueueValidator
     End Sub
 
     Public Function Validate(ByRef Formvalidate As FENVARIO8501Queue) As Boolean Implements ModelValidation.ICustomEntityValidator(Of FENVARIO8501Queue).Validate
+        IsValid = True
 
         Me.FENVARIO8501Queue = Formvalidate
 
@@ -121,7 +122,7 @@ Public Class FENVARIO8501QueueValidator
             If Not Validation.Validate(Me.FENVARIO8501Queue) Then IsValid = False
         Next
 
-        ' On a new instance with no validations, this returns True.
+        ' With no validations, this returns True.
         Return IsValid
 
     End Function

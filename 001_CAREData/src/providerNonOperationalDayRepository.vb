@@ -348,6 +348,7 @@ Public Class providerNonOperationDaysValidator
 
 
     Public Function Validate(ByRef entityToValidate As ProviderNonOperationalDay) As Boolean Implements ICustomEntityValidator(Of ProviderNonOperationalDay).Validate
+        IsValid = True
 
         Me.recordToValidate = entityToValidate
         ' Every rule runs, and a failure does not stop the loop. IsValid turns False when any rule

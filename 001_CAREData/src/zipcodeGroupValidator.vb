@@ -21,6 +21,7 @@ Public Class zipcodeGroupValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ZipcodeGroup) As Boolean Implements ICustomEntityValidator(Of ZipcodeGroup).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
         ' Every rule runs with no early exit, and any single failure makes the result False.
         For Each thisValidation In Me.Validations

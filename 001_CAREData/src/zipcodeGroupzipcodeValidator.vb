@@ -22,6 +22,7 @@ Public Class zipcodeGroupzipcodeValidator
     End Sub
 
     Public Function Validate(ByRef recordToValidate As ZipcodeGroupZip) As Boolean Implements ICustomEntityValidator(Of ZipcodeGroupZip).Validate
+        IsValid = True
         Me.entityRecord = recordToValidate
         ' All rules run, and any failure makes the result False. No failure message is kept here,
         ' unlike the deletion validator.

@@ -109,12 +109,11 @@ Partial Public Class CustomPropertiesValidator
         End With
     End Function
     Public Function Validate(ByRef entity As System.Data.Entity.Core.Objects.DataClasses.EntityObject) As Boolean Implements ICustomEntityValidator(Of System.Data.Entity.Core.Objects.DataClasses.EntityObject).Validate
+        IsValid = True
         ' Checking stops at the first failing rule, so the summary gets one message per call. Each
         ' failing call appends again, with a space in between, so the summary grows across calls.
         For Each validation In Me.Validations
             If Not validation.Validate(entity) Then
-                ' IsValid is only ever set to False here, so a failure from an earlier call still
-                ' makes this return False.
                 Me.IsValid = False
                 Me.ErrorSummary = Me.ErrorSummary & " " & validation.Message
                 Exit For
@@ -123,6 +122,7 @@ Partial Public Class CustomPropertiesValidator
         Return IsValid
     End Function
     Public Function Validate(ByRef entity As ChildProgramSchedule) As Boolean Implements ICustomEntityValidator(Of ChildProgramSchedule).Validate
+        IsValid = True
         ' Unlike the overload above, this does not add the failed rule's message to ErrorSummary.
         For Each validation In Me.Validations
             If Not validation.Validate(entity) Then
