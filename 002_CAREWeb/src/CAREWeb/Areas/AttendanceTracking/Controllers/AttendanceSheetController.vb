@@ -152,7 +152,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
 
             masterCodes = CAREDataRepository.Entities.NewTimeSheet_Program(childID, StartDate, StopDate).ToList
 
-            Return Json(New With {.name = clientName, .pvname = NewTimeSheet_Provider.ProviderName, .pvID = NewTimeSheet_Provider.ProviderID, .prg = masterCodes.ToList()}, JsonRequestBehavior.AllowGet)
+            Return Json(New With {.name = clientName, .pvname = NewTimeSheet_Provider?.ProviderName, .pvID = NewTimeSheet_Provider?.ProviderID, .prg = masterCodes.ToList()}, JsonRequestBehavior.AllowGet)
 
         End Function
 
