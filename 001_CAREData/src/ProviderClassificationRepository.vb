@@ -65,27 +65,31 @@ Public Class ProviderClassificationRepository
     Public Overrides Function Delete(ByVal classification As ProviderClassification) As Boolean
         Dim validator As New ProviderClassificationDeletionValidator(Me)
 
-        'add validtors to be run in the base delete method
+        'add the deletion validator for this call only; it is removed again before returning
         Validators.Add(validator)
 
-        ' Rights are checked before the linked-provider check. A user without delete rights gets
-        ' the permission message even when providers use the entry.
-        If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
-            If validator.Validate(classification) Then
-                'if validations pass, Then perform the delete
-                Entities.DeleteObject(classification)
+        Try
+            ' Rights are checked before the linked-provider check. A user without delete rights gets
+            ' the permission message even when providers use the entry.
+            If SecurityValidations.HasDeleteRights(CannotDeleteMessage) Then
+                If validator.Validate(classification) Then
+                    'if validations pass, Then perform the delete
+                    Entities.DeleteObject(classification)
 
-                ' SaveChanges returns a count of changed rows. Any non-zero count converts to
-                ' True, and 0 converts to False.
-                Return Entities.SaveChanges
+                    ' SaveChanges returns a count of changed rows. Any non-zero count converts to
+                    ' True, and 0 converts to False.
+                    Return Entities.SaveChanges
+                Else
+                    'if the validations fail, throw an error and inform the user of the errors
+                    Throw New ModelValidationException(validator.Message)
+                End If
             Else
-                'if the validations fail, throw an error and inform the user of the errors
-                Throw New ModelValidationException(validator.Message)
+                'if the user does not have delete permission then throw an error so the UI knows something went wrong
+                Throw New ModelValidationException(SecurityValidations.ErrorSummary)
             End If
-        Else
-            'if the user does not have delete permission then throw an error so the UI knows something went wrong
-            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
-        End If
+        Finally
+            Validators.Remove(validator)
+        End Try
     End Function
 
     ''' <summary>
