@@ -42,8 +42,8 @@ Public Class ProviderClassroomRepository
 
     Public Overrides Function List(Optional parentId As Integer = Nothing) As List(Of Classroom)
         ' Listing needs both the form view right and the data-restriction view right for
-        ' UserProviderID.
-        Dim canView As Boolean = SecurityValidations.CheckUserDataRestrictionRights(UserID, "View", 1, UserProviderID)
+        ' the provider being listed (parentId).
+        Dim canView As Boolean = SecurityValidations.CheckUserDataRestrictionRights(UserID, "View", 1, parentId)
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) And canView Then
             ' parentId is a provider ID and defaults to 0. Classrooms come back sorted by name.
