@@ -77,11 +77,15 @@ Public Class ProviderClassroomTeacherRepository
         Dim canDelete As Boolean
 
         ReturnSecurityRights = SecurityRepository.FindObjectRights("ClassroomForm")
-        ' If no classroom is found, Classroom is Nothing and the next line throws.
-        Classroom = CAREDataRepository.ProviderClassroomRepository(0).Find(ClassroomID)
+        ' If no classroom is found, Classroom is Nothing and the constructor's provider ID is kept.
+        If ClassroomID.HasValue Then
+            Classroom = CAREDataRepository.ProviderClassroomRepository(0).Find(ClassroomID.Value)
+        End If
 
         ' This overwrites the provider ID given to the constructor.
-        UserProviderID = Classroom.ProviderID
+        If Classroom IsNot Nothing Then
+            UserProviderID = Classroom.ProviderID
+        End If
 
         ' For an Integer, Nothing is 0, so a provider ID of 0 skips the restriction checks.
         If UserProviderID <> Nothing Then
@@ -95,6 +99,10 @@ Public Class ProviderClassroomTeacherRepository
             Rights.CanAdd = Rights.CanAdd And canAdd
             Rights.CanEdit = Rights.CanEdit And canEdit
             Rights.CanDelete = Rights.CanDelete And canDelete
+            ReturnSecurityRights.CanView = ReturnSecurityRights.CanView And canView
+            ReturnSecurityRights.CanAdd = ReturnSecurityRights.CanAdd And canAdd
+            ReturnSecurityRights.CanEdit = ReturnSecurityRights.CanEdit And canEdit
+            ReturnSecurityRights.CanDelete = ReturnSecurityRights.CanDelete And canDelete
 
             ' One denied right is enough to set the summary, even when the others are granted.
             If canView = False Or canAdd = False Or canEdit = False Or canDelete = False Then
