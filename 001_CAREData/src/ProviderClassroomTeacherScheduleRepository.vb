@@ -83,7 +83,7 @@ Public Class ProviderClassroomTeacherScheduleRepository
         Next
 
         For Each FacilitySchedule As TeacherSchedule In TeacherSchedules
-            CopyDay = CopyDay + FacilitySchedule.Hours
+            CopyDay = CopyDay + FacilitySchedule.Hours.GetValueOrDefault()
         Next
 
     End Function
