@@ -292,7 +292,7 @@ Public Class ProviderPaymentEntryRepository
 
     Public Overloads Function Clear() As Boolean
 
-        Me.Clear(Me.UserID)
+        Return Me.Clear(Me.UserID)
 
     End Function
 
@@ -302,7 +302,7 @@ Public Class ProviderPaymentEntryRepository
         sqlparams(0) = New SqlParameter("@criUserID", userID)
 
         Dim dbUtilities As New DatabaseUtilities(Me.Entities.Connection)
-        Return dbUtilities.ExecuteProcedure("sfrmTimeSheetEntry_ClearResults", sqlparams)
+        Return dbUtilities.ExecuteProcedure("sfrmTimeSheetEntry_ClearResults", sqlparams) = 0
 
     End Function
 
@@ -457,7 +457,7 @@ Public Class ProviderPaymentEntryRepository
         For Each pID In distinctPrograms
             Dim prog = Me.Entities.Programs.Where(Function(e) e.ID = pID).FirstOrDefault()
             Dim rmr As RMRDescription
-            If prog IsNot Nothing And prog.UseProviderRMR = False Then
+            If prog IsNot Nothing AndAlso prog.UseProviderRMR = False Then
                 rmr = Me.Entities.RMRDescriptions.Where(Function(e) e.ID = prog.RMRDescriptionID).FirstOrDefault()
             Else
                 rmr = Me.Entities.RMRDescriptions.Where(Function(e) e.ID = prov.RMRDescriptionID).FirstOrDefault()
@@ -1181,7 +1181,7 @@ Public Class ProviderPaymentEntryRepository
                                           SpecialistID As Integer?,
                                           IncludeAttendance As Integer) As List(Of ProviderPaymentEntry_Item)
 
-        If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "View", ModelValidation.SecurityValidator.RestrictionType.Provider, ProviderID.Value) = True Then
+        If SecurityValidations.CheckUserDataRestrictionRights(Me.UserID, "View", ModelValidation.SecurityValidator.RestrictionType.Provider, ProviderID.GetValueOrDefault()) = True Then
             Return Me.Entities.ProviderPaymentEntry_lstDetail_Multiple(DivisionID, ChildID, ProviderID, DefaultIfEmpty(ProviderAPID, Nothing), ProgramID, Startdate, Stopdate, Me.UserID, SpecialistID, IncludeAttendance).ToList()
         Else
             Return New List(Of ProviderPaymentEntry_Item)
@@ -1380,10 +1380,11 @@ Public Class ProviderPaymentEntryRepository
                         stopDOM = midDate.AddDays(-1)
                         days = DatePart("d", stopDOM)
                         If stopDOM <= StopDate Then
-                            max += Format((((stopDOM.Subtract(StartDate).Days + 1) / days)), "#.00")
+                            max += Format((((stopDOM.Subtract(If(counter = 1, StartDate, startDOM)).Days + 1) / days)), "#.00")
                         Else
                             max += Format((((StopDate.Subtract(startDOM).Days + 1) / days)), "#.00")
                         End If
+                        startDOM = midDate
                     Next
                 Case Else 'Others
                     max = Units
