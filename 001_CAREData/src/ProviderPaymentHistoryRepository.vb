@@ -278,7 +278,7 @@ Public Class ProviderPaymentHistoryRepository
 
                 ' Voiding needs delete rights on this object and Delete rights in every division
                 ' the payment touches.
-                If SecurityValidations.HasDeleteRights(CannotViewMessage, 0) Then
+                If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
                     Dim divisionIDs As List(Of Integer) = GetDivision(batchID, voucherID, dataSource)
                     Dim proceed As Boolean = ValidateDivision(divisionIDs, "Delete")
 
