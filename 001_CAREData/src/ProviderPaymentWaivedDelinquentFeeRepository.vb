@@ -64,6 +64,12 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
 
     Public Overrides Function Delete(ByVal providerPaymentWaivedDelinquentFee As ProviderPaymentWaivedDelinquentFee) As Boolean
 
+        ' Rights are checked against the stored record when one exists.
+        Dim storedFee = (From s In Entities.ProviderPaymentWaivedDelinquentFees
+                         Where s.ID = providerPaymentWaivedDelinquentFee.ID
+                         Select s).FirstOrDefault()
+        If storedFee IsNot Nothing Then providerPaymentWaivedDelinquentFee = storedFee
+
         SetFamilyDivisionID(providerPaymentWaivedDelinquentFee.ChildID)
         UserProviderID = providerPaymentWaivedDelinquentFee.ProviderID
 
@@ -76,6 +82,7 @@ Public Class ProviderPaymentWaivedDelinquentFeeRepository
                         ' The record is reloaded through Find, so deleting also needs view rights;
                         ' without them a CannotViewException is thrown here.
                         providerPaymentWaivedDelinquentFeeToBeDeleted = Find(providerPaymentWaivedDelinquentFee.ID)
+                        If providerPaymentWaivedDelinquentFeeToBeDeleted Is Nothing Then Return False
 
                         Entities.DeleteObject(providerPaymentWaivedDelinquentFeeToBeDeleted)
                         ' SaveChanges returns the number of entries written; it converts to True
