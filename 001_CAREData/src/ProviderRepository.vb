@@ -134,7 +134,7 @@ Public Class ProviderRepository
                 Throw New ModelValidationException(Me.CustomPropertiesValidations.ErrorSummary)
             End If
         Else
-            Throw New ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidationException(securityValidationCheck.ErrorSummary)
         End If
         Return Update
     End Function
@@ -152,7 +152,7 @@ Public Class ProviderRepository
             Me.SaveChanges()
             UpdateRateBook = Me.Find(record.ID)
         Else
-            Throw New ModelValidation.ModelValidationException(Me.SecurityValidations.ErrorSummary)
+            Throw New ModelValidation.ModelValidationException(Me.RateBookSecurityValidations.ErrorSummary)
         End If
         Return UpdateRateBook
     End Function
@@ -222,6 +222,8 @@ Public Class ProviderRepository
                 End If
             End If
             Children = z
+        Else
+            Throw New ModelValidationException("You do not have permission to view data for this provider.")
         End If
     End Function
     Public Function ChildrenList(ByVal ProviderID As Integer, Optional ByVal ChildInactiveMode As Integer = 2) As List(Of Child)
@@ -232,6 +234,8 @@ Public Class ProviderRepository
             ' once across several schedules, ordered by last name, first name, then ID.
             Dim query = From s In Entities.Schedules.Include("Child").Include("Child.Family").Include("Child.Family.FamilySpecialists").Include("Child.Family.FamilySpecialists.Specialist") Where (s.Provider.ID = ProviderID And (ChildInactiveMode = allMode Or (ChildInactiveMode = 1 And (s.Child.TermDate >= Today() Or s.Child.TermDate Is Nothing)) Or (ChildInactiveMode = 0 And s.Child.TermDate < Today))) Select c = s.Child Distinct Order By c.LastName, c.FirstName, c.ID
             Return query.ToList
+        Else
+            Throw New ModelValidationException("You do not have permission to view data for this provider.")
         End If
     End Function
     Public Function Classrooms(ByVal ProviderID As Integer) As List(Of Classroom)
