@@ -108,12 +108,12 @@ Public Class ProviderRequestForDocumentationRepository
         Dim prd = (From c As ProviderRequestForDocumentationRequiredDocument In Entities.ProviderRequestForDocumentationRequiredDocuments
                         Where c.ProviderRequestForDocumentationID = providerRequestForDocumentationID)
 
-        For Each x As ProviderRequestForDocumentationRequiredDocument In prd
-            Entities.DeleteObject(x)
-        Next
-
         ' The add right is checked against the provider ID given when the repository was built.
         If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID) Then
+            For Each x As ProviderRequestForDocumentationRequiredDocument In prd
+                Entities.DeleteObject(x)
+            Next
+
             If documentIDs.Count > 0 Then
                 For Each x As String In documentIDs
                     Dim newPrd As New ProviderRequestForDocumentationRequiredDocument With {.ProviderRequiredDocumentID = x, .ProviderRequestForDocumentationID = providerRequestForDocumentationID}
