@@ -70,12 +70,13 @@ Public Class ProviderTrustlineValidator
       ' with no date fails, while ID 0 or Nothing leaves the check untouched.
       Dim isResultDateChanged = If(provider.TrustlineResultID.HasValue, hasResultDate, False)
 
+      IsValid = True
       If isResultDateChanged Then
         ' A date counts as present whenever GetValue returns anything other than Nothing.
         IsValid = GetValue(provider, Field) IsNot Nothing
       End If
 
-      ' When no result is selected, this returns whatever IsValid already held on this instance.
+      ' When no result is selected, the check passes.
       Return IsValid
 
     End Function
