@@ -62,6 +62,9 @@ Public Class RankRepository
 
     Public Function CopyRanksSchedule(SourceDate As Date, DestinationDate As Date) As Boolean
 
+        If Not SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
         ' True when CopyRank returns any nonzero value. Zero gives False.
         Return Entities.CopyRank(SourceDate, DestinationDate) <> 0
 
@@ -74,6 +77,9 @@ Public Class RankRepository
     ''' </summary>
     Public Function DeleteRankSchedule(EffectiveDate As System.Nullable(Of System.DateTime)) As Boolean
 
+        If Not SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
         Dim Result = Entities.Ranks.Where(Function(e) e.EffectiveDate = EffectiveDate).ToList
         If Result.Count > 0 Then
             For Each obj In Result
