@@ -86,8 +86,16 @@ Public Class RateBookDetailRepository
         Dim UpdatedObject = New Object
         UpdatedObject = record
 
-        SaveChanges()
-        Return Find(UpdatedObject.ID)
+        If SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
+            If CustomPropertiesValidations.Validate(UpdatedObject) Then
+                SaveChanges()
+                Return Find(UpdatedObject.ID)
+            Else
+                Throw New ModelValidationException(CustomPropertiesValidations.ErrorSummary)
+            End If
+        Else
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
     End Function
 
 
