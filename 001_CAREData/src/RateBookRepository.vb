@@ -195,7 +195,7 @@ Public Class RateBookRepository
                 RateBookDetail_Description.Add(New RateBookDetail() With {.ID = 0, .RateBookDetailDescriptionID = r.ID, .RateBookDetailDescription = If(r Is Nothing, Nothing, New RateBookDetailDescription() With {
                                     .Name = r.Name}), .InactiveDate = r.InactiveDate})
             Next
-            RateBookDetail_Description.OrderBy(Function(e) e.RateBookDetailDescription.Name)
+            RateBookDetail_Description = RateBookDetail_Description.Take(1).Concat(RateBookDetail_Description.Skip(1).OrderBy(Function(e) e.RateBookDetailDescription.Name)).ToList
         End If
         ' The "see all options..." entry uses ID -1 and comes last, and it is added only for an
         ' existing rate book.
