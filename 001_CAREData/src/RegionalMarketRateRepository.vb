@@ -98,14 +98,19 @@ Public Class RegionalMarketRateRepository
     End Function
 
     Public Function DeleteRMRSchedule(EffectiveDate As Nullable(Of Date), DescriptionID As Nullable(Of Integer)) As Boolean
-        Dim ToBeDeleted = Entities.RegionalMarketRates.Where(Function(e) e.EffectiveDate = EffectiveDate).ToList()
+        Dim RegionalMarketRates = Entities.RegionalMarketRates.Where(Function(e) e.EffectiveDate = EffectiveDate)
+        If DescriptionID.HasValue Then
+            Dim SelectedDescriptionID = DescriptionID.Value
+            RegionalMarketRates = RegionalMarketRates.Where(Function(e) e.RMRDescriptionID = SelectedDescriptionID)
+        End If
+        Dim ToBeDeleted = RegionalMarketRates.ToList()
         If ToBeDeleted.Count > 0 Then
             For Each record In ToBeDeleted
                 Entities.DeleteObject(record)
                 SaveChanges()
             Next
         End If
-
+        Return True
     End Function
     'If user chooses to create a new description, call function to add description record
 
