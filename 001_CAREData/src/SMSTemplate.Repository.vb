@@ -43,6 +43,9 @@ Public Class SMSTemplateRepository : Inherits EntityListRepository(Of SMSTemplat
     End If
   End Function
   Public Function ListByLanguage(ObjectTypeID As Integer, LanguageID As Integer) As List(Of SMSTemplate)
+    If Not SecurityValidations.HasViewRights(CannotViewMessage) Then
+      Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+    End If
     ' LanguageID 1 gives Spanish templates and 0 gives non-Spanish ones. Any other value gives
     ' both. The category rule per object type matches ListByCategory.
     If ObjectTypeID = 0 Then
