@@ -32,7 +32,7 @@ Partial Public Class Schedule
             ChildBirthDate = Nothing
             If Not ChildReference.EntityKey Is Nothing Then
                 If Not Child Is Nothing Then
-                    ChildBirthDate = Child.BirthDate.Value
+                    ChildBirthDate = Child.BirthDate.GetValueOrDefault()
                 End If
             End If
         End Get
