@@ -25,9 +25,13 @@ Partial Public Class ScheduleDetailRepository : Inherits EntityListRepository(Of
     End Sub
 
     Public Overrides Function Create(record As ScheduleDetail) As ScheduleDetail
-        ' Looks up by the detail's own ID. If no stored detail has that ID, familyDivisionID keeps
-        ' its previous value.
-        SetFamilyDivisionID(record.ID)
+        ' A new detail has no stored ID yet, so the division is read from its schedule when one is
+        ' attached; otherwise it is looked up by the detail's own ID.
+        If record.Schedule IsNot Nothing Then
+            familyDivisionID = record.Schedule.Child.Family.DivisionID
+        Else
+            SetFamilyDivisionID(record.ID)
+        End If
         Return MyBase.Create(record)
     End Function
 
