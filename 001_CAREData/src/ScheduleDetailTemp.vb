@@ -663,8 +663,8 @@ Public Class ScheduleDetailTemp
     ''' depend only on the time of day.
     ''' </summary>
     Public Sub FixTimes()
-        Me.StartTime = FixTime(Me.StartTime)
-        Me.StopTime = FixTime(Me.StopTime)
+        If Me.StartTime.HasValue Then Me.StartTime = FixTime(Me.StartTime)
+        If Me.StopTime.HasValue Then Me.StopTime = FixTime(Me.StopTime)
     End Sub
     ''' <summary>
     ''' This keeps the hour, minute and second and drops both the original date and any fractional
