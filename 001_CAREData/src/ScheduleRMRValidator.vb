@@ -28,10 +28,9 @@ Public Class ScheduleRMRValidator
             ' market rate set up.
             Dim OverrideRMR As Boolean = scheduleRepository.OverrideRMR()
 
-            ' Age is taken at the start date, or today when there is none. It does not fall back
-            ' to the stop date, so with no start date the age is taken today while rates are taken
-            ' at the stop date.
-            age = Utilities.CalculateAge(Me.ChildRepository.Find(dataObject.ChildID).BirthDate, IIf(IsNothing(dataObject.StartDate), Date.Today, dataObject.StartDate))
+            ' Age is taken at the start date, or the stop date when there is none, or today when
+            ' neither is set, matching the date the rates are taken at.
+            age = Utilities.CalculateAge(Me.ChildRepository.Find(dataObject.ChildID).BirthDate, IIf(IsNothing(dataObject.StartDate), IIf(IsNothing(dataObject.StopDate), Date.Today, dataObject.StopDate), dataObject.StartDate))
 
             If Not IsNothing(dataObject.StartDate) Then
                 CalcDate = dataObject.StartDate
