@@ -171,7 +171,8 @@ Public Class ScheduleRepository
             FamilyDataRestrictions = False
         End If
         ''' New Child's family
-        If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Family, originalSchedule.Child.FamilyID) _
+        If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Family,
+                 (From c In Entities.Children Where c.ID = record.ChildID Select c.FamilyID).FirstOrDefault) _
              = False Then
             FamilyDataRestrictions = False
         End If
