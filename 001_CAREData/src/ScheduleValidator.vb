@@ -152,9 +152,9 @@ Public Class ScheduleValidator
 
         Function IsProviderVendor(Schedule As Schedule) As Boolean
             dim provider as Provider = Me.ScheduleRepository.Entities.Providers.FirstOrDefault(Function(e) e.ID = Schedule.ProviderID)
-            ' Only categories 1 and 0 pass. Any other category reaches the end of the function,
+            ' Only categories 1 and 0, or no provider found, pass. Any other category reaches the end of the function,
             ' and a Visual Basic function with no Return gives False, so the schedule fails.
-            If provider.Category = 1 Or provider.Category = 0 Then
+            If provider Is Nothing OrElse (provider.Category = 1 Or provider.Category = 0) Then
                 Return True
             End If
         End Function
@@ -267,7 +267,7 @@ Public Class ScheduleValidator
 
             ' A schedule with no start date passes. The comparison is strict, so a start date
             ' equal to the birth date fails.
-            Return If(schedule.StartDate Is Nothing, True, If(schedule.StartDate > child.BirthDate, True, False))
+            Return If(schedule.StartDate Is Nothing OrElse child Is Nothing, True, If(schedule.StartDate > child.BirthDate, True, False))
 
         End Function
     End Class
@@ -290,6 +290,7 @@ Public Class ScheduleValidator
             ' Whether a reference number is needed comes from the division of the child's family.
             ' It is found through the chain child, then family, then division.
             Dim child = scheduleRepository.Entities.Children.FirstOrDefault(Function(e) e.ID = Schedule.ChildID)
+            If child Is Nothing Then Return True
             Dim family = scheduleRepository.Entities.Families.FirstOrDefault(Function(e) e.ID = child.FamilyID)
             Dim refRequired As Boolean = scheduleRepository.Entities.Divisions.FirstOrDefault(Function(e) e.ID = family.DivisionID).ReferenceNumberRequired
             Dim PaymentSubmitted As Boolean = scheduleRepository.PaymentSubmittedForSched(Schedule.ID, Schedule.StopDate)
@@ -334,6 +335,7 @@ Public Class ScheduleValidator
             ' A missing schedule passes this check.
             If schedule IsNot Nothing Then
                 child = Me.repository.CAREDataRepository.ChildRepository(0).Find(schedule.ChildID)
+                If child Is Nothing Then Return _isValid
                 ' The procedure gets the schedule ID, the family ID, both dates and the caller
                 ' field. Only its first result row is used.
                 Dim result = Me.repository.Entities.Schedule_ValidateFamilyLock(schedule.ID, child.FamilyID, schedule.StartDate, schedule.StopDate, CallerField).FirstOrDefault
