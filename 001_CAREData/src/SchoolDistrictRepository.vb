@@ -70,6 +70,10 @@ Public Class SchoolDistrictRepository
     End Function
 
     Public Function Search(SchoolDistrictID As Integer?, SchoolDistrictName As String) As List(Of SchoolDistrictSearch)
-        Return Entities.SearchSchoolDistrict(SchoolDistrictID, SchoolDistrictName).ToList()
+        If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+            Return Entities.SearchSchoolDistrict(SchoolDistrictID, SchoolDistrictName).ToList()
+        Else
+            Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
     End Function
 End Class
