@@ -109,9 +109,10 @@ Public Class SecureRepository
             connection.Open()
             sprocCommand.ExecuteNonQuery()
             Entities.SaveChanges()
-            connection.Close()
         Catch ex As Exception
-
+            Throw
+        Finally
+            connection.Close()
         End Try
     End Sub
     ''' <summary>
@@ -131,10 +132,12 @@ Public Class SecureRepository
             Dim detailItem = Entities.ViewActivity_ScheduleDetail(lngID).FirstOrDefault
             Dim returnItem = Entities.ViewActivity("tblSchedule", "ScheduleID", lngID).FirstOrDefault
             If detailItem IsNot Nothing Then
+                If returnItem Is Nothing Then returnItem = New ViewActivityItem
                 ' Splits the detail at the first "PRIOR" and drops the character just before it.
                 ' For example, "A=1 PRIOR A=0" gives "A=1" and "PRIOR A=0".
-                Dim OldsubString = detailItem.Detail.Substring(0, detailItem.Detail.IndexOf("PRIOR") - 1)
-                Dim NewsubString = detailItem.Detail.Substring(detailItem.Detail.IndexOf("PRIOR"), detailItem.Detail.Length - detailItem.Detail.IndexOf("PRIOR"))
+                Dim priorIndex = detailItem.Detail.IndexOf("PRIOR")
+                Dim OldsubString = If(priorIndex < 0, detailItem.Detail, detailItem.Detail.Substring(0, Math.Max(priorIndex - 1, 0)))
+                Dim NewsubString = If(priorIndex < 0, "", detailItem.Detail.Substring(priorIndex))
                 returnItem.AuditDate = detailItem.AuditLogDate
                 returnItem.AuditUser = detailItem.FirstName + " " + detailItem.LastName
                 ' The detail is built as HTML markup for display.
