@@ -20,7 +20,7 @@ Module StringExtensions
 
             For Each pi As PropertyInfo In t1.GetProperties(BindingFlags.Instance Or BindingFlags.[Public] Or BindingFlags.GetProperty)
                 Dim pi2 As PropertyInfo = t2.GetProperty(pi.Name, BindingFlags.Instance Or BindingFlags.[Public] Or BindingFlags.SetField)
-                If pi2 IsNot Nothing AndAlso pi2.PropertyType Is pi.PropertyType Then
+                If pi2 IsNot Nothing AndAlso pi2.CanWrite AndAlso pi2.PropertyType Is pi.PropertyType Then
                     pi2.SetValue(dest, pi.GetValue(src, Nothing), Nothing, Nothing, Nothing, Nothing)
                 End If
             Next
