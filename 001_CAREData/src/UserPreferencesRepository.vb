@@ -117,6 +117,7 @@ Function(ctx As CAREEntities, uID As Integer) (
 			Entities.AddToUserPreferences(record)
 		Else
 			rec.Value = record.Value
+			record = rec
 			Me.Update(record)
 		End If
 		' Saves at once, unlike SetPreference's update path, which waits for SavePreferences.
@@ -204,11 +205,11 @@ Function(ctx As CAREEntities, uID As Integer) (
 				' another save runs.
 				rec.Value = preferenceValue
 			Else
-				Dim catID As Integer = IDListByCategory(categoryName).FirstOrDefault
+				Dim catID As Integer = CategoryIDByName(categoryName)
 				Create(New UserPreference() With {.CategoryID = catID, .Name = preferenceName, .UserID = UserID, .Value = preferenceValue})
 			End If
 		Catch ex As Exception
-			'oh well
+			Throw
 		End Try
 	End Sub
 
@@ -233,7 +234,7 @@ Function(ctx As CAREEntities, uID As Integer) (
 				Create(New UserPreference() With {.CategoryID = catID, .Name = preferenceName, .UserID = UserID, .Value = preferenceValue})
 			End If
 		Catch ex As Exception
-			'oh well
+			Throw
 		End Try
 	End Sub
 
