@@ -265,12 +265,12 @@ Public Class UserRepository
                 If PrimaryValidator.Validate(record) Then
                     ' Attempt to add the user
                     Try
-                        Entities.AddToUsers(record)
-                        Entities.SaveChanges()
-
                         AddMembershipUser(record)
                         ' Encode the Password
                         record.Password = StrEncode(record.Password, 1, 1, True)
+
+                        Entities.AddToUsers(record)
+                        Entities.SaveChanges()
 
                         Dim boolshowCaseLoadSys As Boolean
 
@@ -357,7 +357,7 @@ Public Class UserRepository
             'Update Login in aspnet_Users table if it changed
             Dim aspUser = Entities.aspnetUsers.FirstOrDefault(Function(u) u.UserName = mu.Username)
             aspUser.UserName = user.Logon
-            aspUser.LoweredUserName = user.Logon
+            aspUser.LoweredUserName = user.Logon.ToLower()
         End If
 
         SaveChanges()
@@ -391,7 +391,7 @@ Public Class UserRepository
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 
