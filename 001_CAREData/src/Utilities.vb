@@ -27,7 +27,7 @@ Public Module Utilities
         Using maxContext As New CAREEntities
             Dim ds As New CAREDataRepository(maxContext, "noho")
             If fieldName = "SourceScheduleDetailDayID" Then
-                GetNextID = ds.Entities.ScheduleDetailDaysTemp.Select(Function(finc) finc.SourceScheduleDetailDayID).Max() + 1
+                GetNextID = If(ds.Entities.ScheduleDetailDaysTemp.Select(Function(finc) CType(finc.SourceScheduleDetailDayID, Long?)).Max(), 0) + 1
             End If
         End Using
     End Function
@@ -70,7 +70,7 @@ Public Module Utilities
 
     ''' <summary>
     ''' Returns the fiscal year start for StartDate, using the month and day of the ProjectionStart
-    ''' option. With 7/1: 3/15/2021 gives 7/1/2020, and 8/10/2021 gives 7/1/2021. Only the months
+    ''' option. With 7/1: 3/15/2021 gives 7/1/2020, and 8/10/2021 gives 7/1/2021. The month and day
     ''' are compared.
     ''' </summary>
     Public Function CalculateFiscalYear(ByVal StartDate As DateTime, ByVal StopDate As DateTime) As DateTime
@@ -79,9 +79,9 @@ Public Module Utilities
         Using tveeEntity As New CAREEntities
             Dim ds = New CAREDataRepository(tveeEntity, "noho")
             Dim dbUtilities As New DatabaseUtilities(CType(ds.Entities.Connection, EntityConnection))
-            ProjectionStart = CDate(DefaultIfEmpty(dbUtilities.GetSystemOption("ProjectionStart"), 0))
+            ProjectionStart = CDate(DefaultIfEmpty(dbUtilities.GetSystemOption("ProjectionStart"), Date.MinValue))
         End Using
-        If StartDate.Month < ProjectionStart.Month Then
+        If StartDate.Month < ProjectionStart.Month OrElse (StartDate.Month = ProjectionStart.Month AndAlso StartDate.Day < ProjectionStart.Day) Then
             RetDate = DateAdd(DateInterval.Year, -1, New Date(StartDate.Year.ToString(), ProjectionStart.Month.ToString(), ProjectionStart.Day.ToString()))
         Else
             RetDate = ProjectionStart.Month.ToString() & "/" & ProjectionStart.Day.ToString() & "/" & StartDate.Year.ToString()
@@ -208,10 +208,10 @@ Public Module Utilities
                     FixDataType = Trim(varValue)
                     If Right(FixDataType, 1) = ":" Then FixDataType = Left(FixDataType, Len(FixDataType) - 1)
                     FixDataType = Trim(FixDataType)
-                    FixDataType = DateTime.Parse(varValue.ToString)
+                    FixDataType = DateTime.Parse(FixDataType.ToString)
                 Case 2                                                          'Boolean
-                    ' Only "true" maps to True. Every other value, including "1", becomes False.
-                    Select Case varValue
+                    ' Only "true", in any letter case, maps to True. Every other value, including "1", becomes False.
+                    Select Case LCase(varValue.ToString)
                         Case "false"
                             FixDataType = False
                         Case "true"
