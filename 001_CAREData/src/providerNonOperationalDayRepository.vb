@@ -289,6 +289,7 @@ Public Class ProviderNonOperationalDayRepository
     End Function
 
     Public Sub CreateFedsHolidays(Dates As String, Year As Integer, ProviderID As Integer?)
+        If Not Me.SecurityValidations.HasAddRights(CannotAddMessage, 0) Then Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         Dim db As New DatabaseUtilities(Me.Entities.Connection)
         ' Params(3) gives four slots, indexes 0 to 3, one for each procedure parameter.
         Dim params(3) As SqlClient.SqlParameter
@@ -303,7 +304,7 @@ Public Class ProviderNonOperationalDayRepository
 
 
     Public Function CopyHolidays(providerId As Integer, holidayStartDate As Date, holidayStopDate As Date, classroomId As Integer, Pay As Integer)
-        If Me.SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+        If Me.SecurityValidations.HasAddRights(CannotAddMessage, 0) Then
             ' Any nonzero Pay is passed as True, and 0 as False.
             Return Entities.CopyHolidaysToProviderNonOperationalDays(providerId, holidayStartDate, holidayStopDate, classroomId, Pay <> 0)
         Else
