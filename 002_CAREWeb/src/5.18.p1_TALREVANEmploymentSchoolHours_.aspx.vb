@@ -14,9 +14,9 @@ Partial Public Class NineDataElementsReport_TALREVAN_EmploymentSchoolHours2
         Dim MasterDetail As GrapeCity.ActiveReports.SectionReportModel.Detail = Me.Detail
         'Check for the height of the longest field so we can set all the other fields to that 
         For iDay = 1 To 7
-            ' Control names must match the full day name WeekdayName gives for the current
-            ' culture; the first day of week doesn't matter since all seven are visited.
-            sWeekdayName = WeekdayName(iDay, False, vbSystem)
+            ' Control names must match the English full day name of the DayOfWeek value,
+            ' whatever the current culture; all seven days are visited.
+            sWeekdayName = CType(iDay - 1, DayOfWeek).ToString()
             If MasterDetail.Controls("lbl" & sWeekdayName).Height > MaxLabelHeight Then
                 MaxLabelHeight = MasterDetail.Controls("lbl" & sWeekdayName).Height
             End If
@@ -27,7 +27,7 @@ Partial Public Class NineDataElementsReport_TALREVAN_EmploymentSchoolHours2
 
         'Set the days of the week to the labels height
         For iDay = 1 To 7
-            sWeekdayName = WeekdayName(iDay, False, vbSystem)
+            sWeekdayName = CType(iDay - 1, DayOfWeek).ToString()
             MasterDetail.Controls("lbl" & sWeekdayName).Height = MaxLabelHeight
             MasterDetail.Controls("txt" & sWeekdayName).Height = MaxTextHeight
         Next
