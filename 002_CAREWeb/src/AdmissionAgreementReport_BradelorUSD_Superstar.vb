@@ -104,7 +104,7 @@ Public Class AdmissionAgreementReport_BradelorUSD_Superstar
         '
         Me.PageHeader.BackColor = System.Drawing.Color.White
         Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.Label2, Me.Label3, Me.Label0})
-        Me.PageHeader.Height = 1.707417!
+        Me.PageHeader.Height = 1.583333!
         Me.PageHeader.Name = "PageHeader"
         '
         'Label1
