@@ -562,7 +562,7 @@ Partial Public Class AnnualImmunizationReport
         '
         'CheckBox2
         '
-        Me.CheckBox2.DataField = "private"
+        Me.CheckBox2.DataField = "public"
         Me.CheckBox2.Height = 0.2!
         Me.CheckBox2.Left = 2.424!
         Me.CheckBox2.Name = "CheckBox2"
@@ -574,7 +574,7 @@ Partial Public Class AnnualImmunizationReport
         '
         'CheckBox3
         '
-        Me.CheckBox3.DataField = "private"
+        Me.CheckBox3.DataField = "headstart"
         Me.CheckBox3.Height = 0.2!
         Me.CheckBox3.Left = 3.233!
         Me.CheckBox3.Name = "CheckBox3"
