@@ -61,7 +61,7 @@ Partial Public Class AnnualImmunizationReport
 
         ' The operands are Objects, so + adds two numbers but joins two strings ("3" + "2" gives
         ' "32"); FollowUpA and NoFollowUpB must arrive as numbers for this to be a total.
-        Me.Fields("FollowUpTotal").Value = Me.Fields("FollowUpA").Value + Me.Fields("NoFollowUpB").Value
+        Me.Fields("FollowUpTotal").Value = Utilities.DefaultIfEmpty(Me.Fields("FollowUpA").Value, 0) + Utilities.DefaultIfEmpty(Me.Fields("NoFollowUpB").Value, 0)
 
         ' The formatted value replaces the raw zip code in the same field, so later code and bound
         ' controls see only the formatted text.
@@ -100,7 +100,7 @@ Partial Public Class AnnualImmunizationReport
             Utilities.DefaultIfEmpty(Me.Fields("Polio2").Value, 0) +
             Utilities.DefaultIfEmpty(Me.Fields("Polio3").Value, 0)
 
-        ' Same two inputs as FollowUpTotal, but each is passed through DefaultIfEmpty with 0
+        ' Same two inputs as FollowUpTotal, each likewise passed through DefaultIfEmpty with 0
         ' first; for example, FollowUpA 5 and NoFollowUpB 2 give 7.
         Me.Fields("FollowUp").Value = Utilities.DefaultIfEmpty(Me.Fields("FollowUpA").Value, 0) +
             Utilities.DefaultIfEmpty(Me.Fields("NoFollowUpB").Value, 0)
