@@ -62,7 +62,7 @@ Partial Public Class AnnualImmunizationReport_Copy
     ''' as zero, so Varicella0 = 3 with Varicella1 empty gives Varicella = 3.
     ''' </summary>
     Private Sub AnnualImmunizationReport_Copy_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
-        Fields("FollowUpTotal").Value = Fields("FollowUpA").Value + Fields("NoFollowUpB").Value
+        Fields("FollowUpTotal").Value = Utilities.DefaultIfEmpty(Fields("FollowUpA").Value, 0) + Utilities.DefaultIfEmpty(Fields("NoFollowUpB").Value, 0)
         ' The formatted value overwrites the raw field in place, so anything that reads these
         ' fields later sees the formatted text.
         Fields("AgencyProviderZipCode").Value = Utilities.FormatField(Fields("AgencyProviderZipCode").Value, "ZipCode")
@@ -76,8 +76,7 @@ Partial Public Class AnnualImmunizationReport_Copy
         ' This adds five dose counts, so 10, 8, 7, 6 and 5 give DTD = 36.
         Fields("DTD").Value = Utilities.DefaultIfEmpty(Fields("DTD0").Value, 0) + Utilities.DefaultIfEmpty(Fields("DTD1").Value, 0) + Utilities.DefaultIfEmpty(Fields("DTD2").Value, 0) + Utilities.DefaultIfEmpty(Fields("DTD3").Value, 0) + Utilities.DefaultIfEmpty(Fields("DTD4").Value, 0)
         Fields("Polio").Value = Utilities.DefaultIfEmpty(Fields("Polio0").Value, 0) + Utilities.DefaultIfEmpty(Fields("Polio1").Value, 0) + Utilities.DefaultIfEmpty(Fields("Polio2").Value, 0) + Utilities.DefaultIfEmpty(Fields("Polio3").Value, 0)
-        ' This is the same sum as FollowUpTotal, but here an empty count is taken as zero, while
-        ' FollowUpTotal adds the raw values.
+        ' This is the same sum as FollowUpTotal, and here too an empty count is taken as zero.
         Fields("FollowUp").Value = Utilities.DefaultIfEmpty(Fields("FollowUpA").Value, 0) + Utilities.DefaultIfEmpty(Fields("NoFollowUpB").Value, 0)
     End Sub
 
