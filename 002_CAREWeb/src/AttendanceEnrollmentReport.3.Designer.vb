@@ -2051,7 +2051,7 @@ Partial Public Class AttendanceEnrollmentReport
         '
         'TextBox61
         '
-        Me.TextBox61.DataField = "ProgramNameGroup"
+        Me.TextBox61.DataField = "=ProgramNameGroup + "" Total:"""
         Me.TextBox61.Height = 0.1666667!
         Me.TextBox61.Left = 0.0!
         Me.TextBox61.Name = "TextBox61"
