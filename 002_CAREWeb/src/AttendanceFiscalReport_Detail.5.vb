@@ -28,9 +28,10 @@ Partial Public Class AttendanceFiscalReport_Detail
             ' The stop date is read only when a start date is present.
             If Utilities.DefaultIfEmpty(Parameters("@criStopDate").Value, Nothing) IsNot Nothing Then
                 stopDate = Convert.ToDateTime(Parameters("@criStopDate").Value.ToString())
+                Fields("DateRange").Value = String.Format("{0} to {1}", startDate.ToShortDateString, stopDate.ToShortDateString)
+            Else
+                Fields("DateRange").Value = startDate.ToShortDateString
             End If
-
-            Fields("DateRange").Value = String.Format("{0} to {1}", startDate.ToShortDateString, stopDate.ToShortDateString)
 
             Dim startMonth As Date = startDate
             ' Months 1 to 6 map to the January term and 7 to 12 to the July term. For example, a
