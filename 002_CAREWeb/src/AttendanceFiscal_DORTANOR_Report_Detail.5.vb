@@ -32,7 +32,7 @@ Partial Public Class AttendanceFiscal_DORTANOR_Report_Detail
             End If
 
             'Display start and top dates in the header
-            Me.Fields("DateRange").Value = String.Format("{0} to {1}", start_date.ToShortDateString, stop_date.ToShortDateString)
+            Me.Fields("DateRange").Value = String.Format("{0} to {1}", start_date.ToShortDateString, If(stop_date = Date.MinValue, "", stop_date.ToShortDateString))
 
             '07/17/2018 CDNFS-45: Spring semester starts with P5, fall semester starts with P7
             Dim semester_end_date As Date = start_date
