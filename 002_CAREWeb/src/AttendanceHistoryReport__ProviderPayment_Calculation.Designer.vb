@@ -155,7 +155,7 @@ Partial Class AttendanceHistoryReport__ProviderPayment_Calculation
         '
         'Label23
         '
-        Me.Label23.DataField = " PaymentType"
+        Me.Label23.DataField = "PaymentType"
         Me.Label23.Height = 0.2309999!
         Me.Label23.HyperLink = Nothing
         Me.Label23.Left = 2.769333!
