@@ -842,8 +842,8 @@ Partial Public Class AttendanceSheetReport_DailyByClassroom
         OleDBDataSource1.SQL = "Select * from [qrptTimeSheet_DailyByClassroom]"
         Me.DataSource = OleDBDataSource1
         Me.PageSettings.Margins.Bottom = 0.25!
-        Me.PageSettings.Margins.Left = 0.5!
-        Me.PageSettings.Margins.Right = 0.5!
+        Me.PageSettings.Margins.Left = 0.25!
+        Me.PageSettings.Margins.Right = 0.25!
         Me.PageSettings.Margins.Top = 0.25!
         Me.PageSettings.PaperHeight = 11.0!
         Me.PageSettings.PaperWidth = 8.5!
