@@ -729,7 +729,7 @@ Partial Class AttendanceSheetReport_Evvavik
         Me.Label707.Name = "Label707"
         Me.Label707.Style = "color: Black; font-size: 6pt; font-weight: normal; text-align: center"
         Me.Label707.Tag = "Spanish=1"
-        Me.Label707.Text = "INICIALES DEL PROVEEDOR6"
+        Me.Label707.Text = "INICIALES DEL PROVEEDOR"
         Me.Label707.Top = 3.76!
         Me.Label707.Width = 0.6659721!
         '
