@@ -115,7 +115,7 @@ Partial Public Class AttendanceSheetReport_GARBEMEX
 	''' and any other value, including an empty one, selects TImeSheetIDFooter.
 	''' </summary>
 	Private Sub SpanishPageFooter_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles SpanishPageFooter.Format
-		If txtSpanish.Value = 1 Then
+		If Not String.IsNullOrEmpty(Convert.ToString(txtSpanish.Value)) AndAlso txtSpanish.Value = 1 Then
 			Me.TImeSheetIDFooter.Visible = False
 			Me.SpanishPageFooter.Visible = True
 		Else
