@@ -110,12 +110,13 @@ Partial Public Class AttendanceSheetReport_GARBEMEX_DORROVO
         ' FamilyPhone keeps its raw value.
         Me.Fields("Phone").Value = Utilities.FormatField(Me.Fields("FamilyPhone").Value, "PhoneNumber")
 
-        ' Both ProviderName and ProviderID must be non-null; otherwise this handler does not set
+        ' Both ProviderName and ProviderID must be non-null; otherwise this handler clears
         ' ProviderNameFormatted for the row. There is no space before the bracket, so a name
         ' "Smith" with ID 12 shows as "Smith(12)".
         If Me.Fields("ProviderName").Value IsNot DBNull.Value And Me.Fields("ProviderID").Value IsNot DBNull.Value Then
             Me.Fields("ProviderNameFormatted").Value = Me.Fields("ProviderName").Value & "(" & Me.Fields("ProviderID").Value & ")"
-
+        Else
+            Me.Fields("ProviderNameFormatted").Value = String.Empty
         End If
         Me.Fields("AgencyPhoneFormatted").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
 
