@@ -73,9 +73,8 @@ Public Class AttendanceSheetReport_GARMEZA
     End Sub
 
     Private Sub ClassroomIDHeader_Format(sender As Object, e As EventArgs) Handles ClassroomIDHeader.Format
-        ' This replaces the footer's {PageNumber} format with literal text. Nothing restores it,
-        ' so every later footer shows "Page 1".
-        Me.ReportInfo1.FormatString = "Page 1"
+        ' This sets the footer's format so it shows the current {PageNumber}.
+        Me.ReportInfo1.FormatString = "Page {PageNumber}"
     End Sub
 
 End Class
