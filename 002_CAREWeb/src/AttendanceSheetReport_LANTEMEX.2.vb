@@ -17,7 +17,7 @@ Partial Public Class AttendanceSheetReport_LANTEMEX
         Fields("AccountantName").Value = Utilities.FixName(Fields("AccountantFirstName").Value, Fields("AccountantLastName").Value, 0)
 
         Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
-        Fields("ProviderAddressFormatted").Value = Fields("ProviderAddress1").Value & "" & Fields("ProviderAddress2").Value & "" & Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, False)
+        Fields("ProviderAddressFormatted").Value = Fields("ProviderAddress1").Value & " " & Fields("ProviderAddress2").Value & " " & Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, False)
 
     End Sub
     Private Sub AttendanceSheetReport_LANTEMEX_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
@@ -37,8 +37,8 @@ Partial Public Class AttendanceSheetReport_LANTEMEX
     End Sub
 
     Private Sub FamilyFeeFooter_Format(sender As Object, e As EventArgs) Handles FamilyFeeFooter.Format
-        ' Shows the footer when either fee's text compares greater than "0" as a string.
-        FamilyFeeFooter.Visible = txtFullTimeFee.Value.ToString > "0" Or txtPartTimeFee.Value.ToString > "0"
+        ' Shows the footer when either fee is numerically greater than zero.
+        FamilyFeeFooter.Visible = Val(txtFullTimeFee.Value.ToString) > 0 Or Val(txtPartTimeFee.Value.ToString) > 0
     End Sub
 
 
