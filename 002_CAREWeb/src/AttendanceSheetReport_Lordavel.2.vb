@@ -69,8 +69,8 @@ Partial Public Class AttendanceSheetReport_Lordavel
 
         Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
 
-        ' When AgencyName is null, AgencyUse is not assigned here.
-        If Fields("AgencyName").Value IsNot DBNull.Value Then Fields("AgencyUse").Value = "FOR " & UCase(Fields("AgencyName").Value) & " USE ONLY"
+        ' When AgencyName is null, AgencyUse is set to an empty string.
+        If Fields("AgencyName").Value IsNot DBNull.Value Then Fields("AgencyUse").Value = "FOR " & UCase(Fields("AgencyName").Value) & " USE ONLY" Else Fields("AgencyUse").Value = String.Empty
 
         Fields("ProviderZipCode").Value = Utilities.FormatField(Fields("ProviderZipCode").Value, "ZipCode")
 
