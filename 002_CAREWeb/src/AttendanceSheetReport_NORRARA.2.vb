@@ -98,11 +98,13 @@ Partial Public Class AttendanceSheetReport_NORRARA
         Dim LogoImageBytes = AllAgencyLogo(LogoAgencyID)
 
         ' Arrays of zero or one byte are treated as having no logo. When skipped, the picture
-        ' keeps whatever image it already held.
+        ' is cleared.
         If LogoImageBytes.Length > 1 Then
             ' convert byte array to the image
             Dim ImageFromByteArray = Image.FromStream(New MemoryStream(LogoImageBytes))
             LogoImage.Image = ImageFromByteArray
+        Else
+            LogoImage.Image = Nothing
         End If
     End Sub
 
