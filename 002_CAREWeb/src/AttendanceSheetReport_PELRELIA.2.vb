@@ -64,11 +64,12 @@ Partial Public Class AttendanceSheetReport_PELRELIA
         ' An empty AgencyID becomes 0, which finds a logo only if the procedure returned a row for
         ' agency 0.
         Dim AgencyID = CType(Utilities.DefaultIfEmpty(Fields("AgencyID").Value, 0), Integer)
+        LogoImage.Image = Nothing
         If AllAgencyLogo.ContainsKey(AgencyID) Then
             Dim bytLogo() As Byte = AllAgencyLogo(AgencyID)
             Dim image As Image
             ' A logo of zero or one byte is treated as no logo. When nothing matches, the picture
-            ' keeps the image set for an earlier row rather than being cleared.
+            ' stays cleared for this row.
             If bytLogo.Length > 1 Then
                 image = Image.FromStream(New IO.MemoryStream(bytLogo))
                 LogoImage.Image = image
