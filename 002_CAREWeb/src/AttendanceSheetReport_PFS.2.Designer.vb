@@ -571,7 +571,7 @@ Partial Class AttendanceSheetReport_PFS
         Me.Label601.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: center; ddo-char-s" &
     "et: 1"
         Me.Label601.Tag = ""
-        Me.Label601.Text = "PARENT SIGN IN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "THIS COLUMN ONLY"
+        Me.Label601.Text = "PARENT SIGN OUT" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "THIS COLUMN ONLY"
         Me.Label601.Top = 2.458333!
         Me.Label601.Width = 3.625!
         '
