@@ -49,6 +49,8 @@ Partial Public Class AttendanceSheetReport_TALREVAN_Bridge
         Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
         If Fields("AgencyName").Value IsNot DBNull.Value Then
             Fields("AgencyUse").Value = "FOR " & UCase(Fields("AgencyName").Value) & " USE ONLY"
+        Else
+            Fields("AgencyUse").Value = ""
         End If
 
         Fields("ProviderAddress").Value = Utilities.DefaultIfEmpty(Fields("ProviderAddress1").Value, " ") & " " & Utilities.DefaultIfEmpty(Fields("ProviderAddress2").Value, " ") & " " & Utilities.DefaultIfEmpty(Fields("CityStateZip").Value, " ")
