@@ -21,7 +21,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
         sDay(5) = " Thu" ' thursday
         sDay(6) = " Fri" ' friday
         sDay(7) = " Sat" ' saturday
-        NumOfDays = DatePart("d", Utilities.LastDayOfMonth(TimesheetStopDate))
+        NumOfDays = DatePart("d", Utilities.LastDayOfMonth(TimesheetStartDate))
 
         For iDay = 1 To NumOfDays
             udtTimesheet(iDay) = New udtTimesheet
@@ -42,14 +42,14 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
             txtDay.Value = ""
             txtDate.Value = ""
 
-            ' For example, a February 2024 stop date gives 29, so days 30 and 31 get no label.
-            If iDay <= DatePart(DateInterval.Day, Utilities.LastDayOfMonth(TimesheetStopDate)) Then
+            ' For example, a February 2024 start date gives 29, so days 30 and 31 get no label.
+            If iDay <= DatePart(DateInterval.Day, Utilities.LastDayOfMonth(TimesheetStartDate)) Then
                 txtDay.Value = sDay(DatePart(DateInterval.Weekday, DateSerial(DatePart(DateInterval.Year, TimesheetStartDate), DatePart(DateInterval.Month, TimesheetStartDate), iDay)))
                 txtDate.Value = DatePart(DateInterval.Month, TimesheetStartDate).ToString & "/" & iDay.ToString
                 Dim sdate As String
                 sdate = DatePart(DateInterval.Month, TimesheetStartDate).ToString & "/" & iDay.ToString & "/" & DatePart(DateInterval.Year, TimesheetStartDate).ToString
-                Week.Visible = (CDate(sdate).DayOfWeek = DayOfWeek.Saturday)
-                lblWeek.Visible = (CDate(sdate).DayOfWeek = DayOfWeek.Saturday)
+                Week.Visible = (Date.Parse(sdate, System.Globalization.CultureInfo.InvariantCulture).DayOfWeek = DayOfWeek.Saturday)
+                lblWeek.Visible = (Date.Parse(sdate, System.Globalization.CultureInfo.InvariantCulture).DayOfWeek = DayOfWeek.Saturday)
 
                 If iDay <= 30 Then
 
@@ -66,7 +66,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
                 End If
             End If
             ' Runs after the Saturday check, so the last day always gets a week divider.
-            If iDay = DatePart(DateInterval.Day, Utilities.LastDayOfMonth(TimesheetStopDate)) Then
+            If iDay = DatePart(DateInterval.Day, Utilities.LastDayOfMonth(TimesheetStartDate)) Then
                 Week.Visible = True
                 lblWeek.Visible = True
                 Me.Detail.Controls("Line_" & iDay).Visible = False
