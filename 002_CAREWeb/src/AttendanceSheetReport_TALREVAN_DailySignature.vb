@@ -101,7 +101,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
         ' its own line, giving up to three lines: Address1, Address2, city-state-zip.
         Me.Fields("ProviderAddress").Value = Utilities.DefaultIfEmpty(Me.Fields("Address1").Value, " ") & " "
         ' A DBNull Address2 adds no line, so the address stays one line shorter.
-        If Me.Fields("Address2").Value IsNot DBNull.Value Then
+        If Me.Fields("Address2").Value IsNot DBNull.Value AndAlso CStr(Me.Fields("Address2").Value) <> "" Then
             Me.Fields("ProviderAddress").Value += Utilities.DefaultIfEmpty(Environment.NewLine + Me.Fields("Address2").Value, " ") & " "
         End If
         If Me.Fields("ProviderCityStateZip").Value IsNot DBNull.Value Then
@@ -141,13 +141,14 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
         End If
 
         Dim FamilyImage As Image
+        Me.LogoImage.Image = Nothing
         ' The Image field may be missing from the data source, so it is checked before its value
         ' is read.
         If Me.Fields("Image") IsNot Nothing Then
             If Me.Fields("Image").Value IsNot DBNull.Value Then
                 Dim ImageBytes As Byte() = CType(Me.Fields("Image").Value, Byte())
                 ' The photo is loaded only when the field holds more than one byte. Otherwise
-                ' LogoImage is not assigned in this pass.
+                ' LogoImage stays empty in this pass.
                 If ImageBytes.Length > 1 Then
                     FamilyImage = Image.FromStream(New System.IO.MemoryStream(ImageBytes))
                     Me.LogoImage.Image = FamilyImage
