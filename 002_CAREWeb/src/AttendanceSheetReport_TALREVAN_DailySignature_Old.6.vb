@@ -160,6 +160,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature_Old
             ' sheet.
             txtDay.Value = ""
             txtDate.Value = ""
+            If intCtr < 30 Then Me.Detail.Controls("Line" & intCtr).Visible = False
 
             ' Day slots past the month's last day stay blank, so February 2024 fills 1 to 29 and
             ' leaves 30 and 31 empty. The day count comes from StopDate's month, but the weekday
