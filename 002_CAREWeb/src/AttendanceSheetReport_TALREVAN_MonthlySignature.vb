@@ -191,6 +191,12 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
             ' month.
             txtDayName.Value = ""
             txtDateNames.Value = ""
+            txtWeeks.Visible = False
+            lblWeeks.Visible = False
+            linWeeks.Visible = False
+            If i <= 30 Then
+                Detail.Controls("Line" & CStr(i)).Visible = False
+            End If
 
             If i <= DateAndTime.DatePart(DateInterval.Day, Utilities.LastDayOfMonth(StopDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) Then
 
