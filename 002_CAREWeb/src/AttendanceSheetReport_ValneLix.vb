@@ -30,10 +30,12 @@ Partial Public Class AttendanceSheetReport_ValneLix
         Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
         Me.Fields("AgencyPhoneFormatted").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
         Me.Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZipCode").Value, False)
-        ' AgencyUse is set only when an agency name is present. For example, "Example" becomes
+        ' AgencyUse is filled when an agency name is present and cleared otherwise. For example, "Example" becomes
         ' "FOR EXAMPLE USE ONLY".
         If Me.Fields("AgencyName").Value IsNot DBNull.Value Then
             Me.Fields("AgencyUse").Value = "FOR " & UCase(Me.Fields("AgencyName").Value) & " USE ONLY"
+        Else
+            Me.Fields("AgencyUse").Value = ""
         End If
         ' The zip code is formatted here first, so ProviderCityStateZip below is built from the
         ' formatted value. Keep these two steps in this order.
@@ -56,9 +58,9 @@ Partial Public Class AttendanceSheetReport_ValneLix
     End Sub
 
     Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
-        ' Detail controls keep their visibility from one record to the next. The 28, 29 and 30
-        ' branches only hide columns, and only the final branch makes all three columns visible
-        ' again. CDate fails if AttStopDate is DBNull or not a date. The week arguments have no
+        ' Detail controls keep their visibility from one record to the next, so every branch sets
+        ' the visibility of all three columns, hiding or showing each one. CDate fails if
+        ' AttStopDate is DBNull or not a date. The week arguments have no
         ' effect when reading the day of the month.
         Dim TheDay As Integer = DatePart(DateInterval.Day, CDate(Me.Fields("AttStopDate").Value), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
 
@@ -94,6 +96,15 @@ Partial Public Class AttendanceSheetReport_ValneLix
             Me.line6_31.Visible = False
             Me.line7_31.Visible = False
         ElseIf (TheDay = 29) Then
+            Me.Box_29.Visible = True
+            Me.txtDay29.Visible = True
+            Me.line1_29.Visible = True
+            Me.line2_29.Visible = True
+            Me.line3_29.Visible = True
+            Me.line4_29.Visible = True
+            Me.line5_29.Visible = True
+            Me.line6_29.Visible = True
+            Me.line7_29.Visible = True
             Me.Box_30.Visible = False
             Me.txtDay30.Visible = False
             Me.line1_30.Visible = False
@@ -113,6 +124,24 @@ Partial Public Class AttendanceSheetReport_ValneLix
             Me.line6_31.Visible = False
             Me.line7_31.Visible = False
         ElseIf (TheDay = 30) Then
+            Me.Box_29.Visible = True
+            Me.txtDay29.Visible = True
+            Me.line1_29.Visible = True
+            Me.line2_29.Visible = True
+            Me.line3_29.Visible = True
+            Me.line4_29.Visible = True
+            Me.line5_29.Visible = True
+            Me.line6_29.Visible = True
+            Me.line7_29.Visible = True
+            Me.Box_30.Visible = True
+            Me.txtDay30.Visible = True
+            Me.line1_30.Visible = True
+            Me.line2_30.Visible = True
+            Me.line3_30.Visible = True
+            Me.line4_30.Visible = True
+            Me.line5_30.Visible = True
+            Me.line6_30.Visible = True
+            Me.line7_30.Visible = True
             Me.Box_31.Visible = False
             Me.txtDay31.Visible = False
             Me.line1_31.Visible = False
