@@ -195,7 +195,7 @@ Partial Public Class AttendanceSheetReport_ZENLELIX
     "-align: center; ddo-char-set: 1"
         CType(Me.txtRangeA1, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
         Me.txtRangeA1.Text = Nothing
-        CType(Me.txtRangeA1, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.156!
+        CType(Me.txtRangeA1, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 1.343667!
         CType(Me.txtRangeA1, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 0.9583333!
         CType(Me.txtRangeA2, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.6666667!
         CType(Me.txtRangeA2, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 1.958333!
