@@ -33,6 +33,9 @@ Partial Public Class AttendanceSheetReport_ZENLELIX
         If CDate(Me.Fields("SchedStopDate").Value) >= CDate(Me.Fields("StartDate").Value) And CDate(Me.Fields("SchedStopDate").Value) <= DateAdd("M", 1, CDate(Me.Fields("StopDate").Value)) Then
             txtReferralStop.Visible = True
             txtReferralStop.Value = "THIS REFERRAL WILL END ON " & Utilities.FormatField(Me.Fields("SchedStopDate").Value, "mmmm d yyyy")
+        Else
+            txtReferralStop.Visible = False
+            txtReferralStop.Value = ""
         End If
 
         If (Me.Fields("AgencyLogo") IsNot Nothing) Then
@@ -59,6 +62,8 @@ Partial Public Class AttendanceSheetReport_ZENLELIX
         ' Rates are read by column position (5 to 10), so the stored procedure must keep its
         ' column order. Each row replaces the FT text and appends the PT text, so the values from
         ' later rows are the ones shown.
+        txtProvRateReg.Value = ""
+        txtProvRateVac.Value = ""
         For Each row As DataRow In reportData.Tables(0).Rows
             If row.ItemArray(6) IsNot DBNull.Value Then txtProvRateReg.Value = "Reg FT: " & Format(row.ItemArray(6), "Currency")
             If row.ItemArray(7) IsNot DBNull.Value Then txtProvRateReg.Value += " PT: " & Format(row.ItemArray(7), "Currency") & " " & row.ItemArray(5)
