@@ -97,11 +97,12 @@ Partial Public Class AttendanceSheetReport_ZalveVex
         ' The Dictionary indexer throws KeyNotFoundException when no logo row was loaded for this
         ' agency ID.
         Dim ReportImageData As Byte() = AllAgencyLogo(CurrentAgencyID)
-        ' Data of zero or one byte is not decoded, and LogoImage keeps whatever image an earlier
-        ' page set.
+        ' Data of zero or one byte is not decoded, and LogoImage is cleared for this page.
         If (ReportImageData.Length > 1) Then
             ImageByte = Image.FromStream(New System.IO.MemoryStream(ReportImageData))
             LogoImage.Image = ImageByte
+        Else
+            LogoImage.Image = Nothing
         End If
     End Sub
 
