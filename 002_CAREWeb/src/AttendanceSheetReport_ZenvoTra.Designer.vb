@@ -551,7 +551,7 @@ Partial Public Class AttendanceSheetReport_ZenvoTra
         Me.Label3.Style = "color: Black; font-family: Times New Roman; font-size: 10pt; font-weight: normal;" &
     " text-align: center; vertical-align: middle; ddo-char-set: 1"
         Me.Label3.Tag = ""
-        Me.Label3.Text = "TIME OUT"
+        Me.Label3.Text = "TIME IN"
         Me.Label3.Top = 2.36!
         Me.Label3.Width = 1.104!
         '
@@ -564,7 +564,7 @@ Partial Public Class AttendanceSheetReport_ZenvoTra
         Me.Label589.Style = "color: Black; font-family: Times New Roman; font-size: 10pt; font-weight: normal;" &
     " text-align: center; vertical-align: middle; ddo-char-set: 1"
         Me.Label589.Tag = ""
-        Me.Label589.Text = "TIME IN"
+        Me.Label589.Text = "TIME OUT"
         Me.Label589.Top = 2.36!
         Me.Label589.Width = 1.25!
         '
@@ -604,7 +604,7 @@ Partial Public Class AttendanceSheetReport_ZenvoTra
     " text-align: center; ddo-char-set: 1"
         Me.Label511.Tag = ""
         Me.Label511.Text = "DATE"
-        Me.Label511.Top = 1.961!
+        Me.Label511.Top = 2.188!
         Me.Label511.Width = 0.5208333!
         '
         'Label518
