@@ -478,7 +478,7 @@ Partial Public Class AttendanceSheetStatusReport
         'Label5
         '
         Me.Label5.Height = 0.1667!
-        Me.Label5.HyperLink = "PrimaryName"
+        Me.Label5.HyperLink = Nothing
         Me.Label5.Left = 5.25!
         Me.Label5.Name = "Label5"
         Me.Label5.Style = "color: Navy; font-family: Arial; font-size: 8pt; font-style: normal; font-weight: " &
