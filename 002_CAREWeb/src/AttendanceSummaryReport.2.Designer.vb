@@ -1547,6 +1547,7 @@ Partial Public Class AttendanceSummaryReport
         Me.TextBox52.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
         Me.TextBox52.Text = "TotalProviderFullTimePlus"
         Me.TextBox52.Top = 0!
+        Me.TextBox52.Visible = False
         Me.TextBox52.Width = 0.2813!
         '
         'TextBox53
