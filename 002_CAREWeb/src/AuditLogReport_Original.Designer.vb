@@ -151,7 +151,10 @@ Partial Class AuditLogReport_Original
         Me.Text23.Style = "color: Black; font-family: Times New Roman; font-size: 12pt; font-weight: bold; t" & _
             "ext-align: left"
         Me.Text23.Tag = ""
-        Me.Text23.Text = "=Count([LogItem])"
+        Me.Text23.DataField = "LogItem"
+        Me.Text23.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.Text23.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text23.Text = "LogItem"
         Me.Text23.Top = 0.0!
         Me.Text23.Width = 2.135417!
         '
