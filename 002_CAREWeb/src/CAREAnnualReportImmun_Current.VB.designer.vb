@@ -536,7 +536,7 @@ Partial Public Class AnnualImmunizationReport_Worksheet
 		Me.CheckBox1.Text = "private"
 		Me.CheckBox1.Top = 1.312!
 		Me.CheckBox1.Width = 0.51!
-		Me.CheckBox2.DataField = "private"
+		Me.CheckBox2.DataField = "public"
 		Me.CheckBox2.Height = 0.2!
 		Me.CheckBox2.Left = 2.446!
 		Me.CheckBox2.Name = "CheckBox2"
@@ -545,7 +545,7 @@ Partial Public Class AnnualImmunizationReport_Worksheet
 		Me.CheckBox2.Text = "public"
 		Me.CheckBox2.Top = 1.312!
 		Me.CheckBox2.Width = 0.51!
-		Me.CheckBox3.DataField = "private"
+		Me.CheckBox3.DataField = "headstart"
 		Me.CheckBox3.Height = 0.2!
 		Me.CheckBox3.Left = 3.255!
 		Me.CheckBox3.Name = "CheckBox3"
