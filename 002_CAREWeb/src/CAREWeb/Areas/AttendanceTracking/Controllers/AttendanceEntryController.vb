@@ -195,7 +195,9 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
             'classrooms
             Dim classrooms As New List(Of Classroom)
             classrooms.Add(New Classroom With {.Name = ""})
-            classrooms.AddRange(_AttRepository.Classrooms(attEntry.ProviderID))
+            If Not attEntry Is Nothing Then
+                classrooms.AddRange(_AttRepository.Classrooms(attEntry.ProviderID))
+            End If
             ViewData("Classrooms") = classrooms
 
             ViewData("NewLine") = True
@@ -577,16 +579,25 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
         End Function
 
         Function Clear(childID As Integer?, providerID As Integer?, StartDate As Date, stopdate As Date) As JsonResult
+            If Not _AttRepository.ValidateDivision(childID, providerID, StartDate, stopdate, Nothing, "Attendance") Then
+                Return Json(New With {.success = False, .message = "You do not have permission to change data for families outside of your division."}, JsonRequestBehavior.AllowGet)
+            End If
             _AttRepository.Clear(childID, providerID, StartDate, stopdate)
             Return Json(New With {.success = True}, JsonRequestBehavior.AllowGet)
         End Function
 
         Function ClearBulk(ProviderID As Integer, ClassroomID As Integer?, StartDate As Date, Stopdate As Date) As JsonResult
+            If Not _AttRepository.ValidateDivision(0, ProviderID, StartDate, Stopdate, ClassroomID, "Attendance") Then
+                Return Json(New With {.success = False, .message = "You do not have permission to change data for families outside of your division."}, JsonRequestBehavior.AllowGet)
+            End If
             _AttRepository.ClearBulk(ProviderID, ClassroomID, StartDate, Stopdate)
             Return Json(New With {.success = True}, JsonRequestBehavior.AllowGet)
         End Function
 
         Function Clear_Daily(ChildID As Integer?, ProviderID As Integer, ClassroomID As Integer?, AttendanceDate As Date) As JsonResult
+            If Not _AttRepository.ValidateDivision(If(IsNothing(ChildID), 0, ChildID), ProviderID, AttendanceDate, AttendanceDate, If(IsNothing(ClassroomID), 0, ClassroomID), "Attendance") Then
+                Return Json(New With {.success = False, .message = "You do not have permission to change data for families outside of your division."}, JsonRequestBehavior.AllowGet)
+            End If
             _AttRepository.ClearDaily(If(IsNothing(ChildID), 0, ChildID), ProviderID, If(IsNothing(ClassroomID), 0, ClassroomID), AttendanceDate)
             Return Json(New With {.success = True}, JsonRequestBehavior.AllowGet)
         End Function
@@ -701,7 +712,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
         Function PopulateProviderList(childID As Integer?, startDate As Date?, stopDate As Date?) As ContentResult
             Dim writer As String = ""
             For Each e As Provider In _AttRepository.Providers(childID, startDate, stopDate)
-                writer += "<option value=""" & e.ID.ToString & """>" & e.Name & "</option>"
+                writer += "<option value=""" & e.ID.ToString & """>" & Server.HtmlEncode(e.Name) & "</option>"
             Next
 
             Return Content(writer, "text/html")
