@@ -1,5 +1,6 @@
 Imports System
 Imports System.Collections.Generic
+Imports System.Globalization
 Imports System.Linq
 Imports System.Web
 Imports System.Web.Mvc
@@ -64,11 +65,11 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
 
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDate("CriteriaStartDate", "A valid start date is required."))
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDate("CriteriaStopDate", "A valid stop date is required."))
-            Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDateRange("CriteriaStartDate", "StopDate", "The stop date must be on or after the start date."))
+            Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateDateRange("CriteriaStartDate", "CriteriaStopDate", "The stop date must be on or after the start date."))
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateNotEmpty("CriteriaStartDate", "You must enter a start date."))
             Validator.Validations.Add(New CAREData.ModelValidation.Validations.ValidateNotEmpty("CriteriaStopDate", "You must enter a stop date."))
 
-            ViewData("ClientSideValidations").addrange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             ViewData("AccountClosingDate") = _AttRepository.AccountingClosingDateOption.ToString("d")
 
@@ -208,8 +209,10 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
             Dim startDate As DateTime
             Dim stopDate As DateTime
 
-            DateTime.TryParse(String.Format("{0}/{1}/{2}", startMonth.ToString, startDay.ToString, startYear.ToString), startDate)
-            DateTime.TryParse(String.Format("{0}/{1}/{2}", stopMonth.ToString, stopDay.ToString, stopYear.ToString), stopDate)
+            If Not DateTime.TryParse(String.Format("{0}/{1}/{2}", startMonth.ToString, startDay.ToString, startYear.ToString), CultureInfo.InvariantCulture, DateTimeStyles.None, startDate) OrElse
+               Not DateTime.TryParse(String.Format("{0}/{1}/{2}", stopMonth.ToString, stopDay.ToString, stopYear.ToString), CultureInfo.InvariantCulture, DateTimeStyles.None, stopDate) Then
+                Return Json(New With {.success = False})
+            End If
 
             _AttRepository.Clear(childID, providerID, startDate, stopDate)
 
