@@ -107,7 +107,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
             Try
 
                 ' Every path returns the Index view. Model validation errors are added to the
-                ' page, but any other exception returns it with no error shown.
+                ' page, and any other exception adds a general error message to it.
                 entityRecord = RepositoryInterface.Create(entityRecord)
 
                 Return View("Index", entityRecord)
@@ -118,6 +118,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
                 Return View("Index", entityRecord)
 
             Catch ex As Exception
+                ModelState.AddModelError(String.Empty, "The status entry could not be saved.")
                 Return View("Index", entityRecord)
             End Try
 
