@@ -58,7 +58,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 childAbsence = New CAREData.ChildAbsence
             Catch ex As Exception
                 ProcessSystemError(ex)
-                Return RedirectToAction("Show")
+                Return RedirectToAction("List", New With {.childID = childID})
             End Try
 
             Return View(childAbsence)
