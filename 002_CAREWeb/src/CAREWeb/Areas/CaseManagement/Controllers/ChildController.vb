@@ -443,9 +443,6 @@ Partial Public Class ChildController
         ValidationList.AddRange(ChildRepository.CustomPropertiesValidations.ClientSideValidations)
         ViewData("ClientSideValidations").AddRange(ValidationList)
 
-        ViewData("DefaultCaseNumber") = ChildRepository.DefaultCaseNumber(ID)
-        ViewData("ChildGetsFamilyCaseNumber") = ChildRepository.ChildGetsFamilyCaseNumber(ID)
-
         PopulateChildInformationLists()
 
         Dim c As Child
@@ -454,6 +451,8 @@ Partial Public Class ChildController
             ' This is recorded before UpdateChildInformation can overwrite FamilyID from the form,
             ' so the repository still knows which family the child had.
             ChildRepository.OriginalFamilyID = c.FamilyID
+            ViewData("DefaultCaseNumber") = ChildRepository.DefaultCaseNumber(c.FamilyID)
+            ViewData("ChildGetsFamilyCaseNumber") = ChildRepository.ChildGetsFamilyCaseNumber(c.FamilyID)
         Catch ex As ModelValidation.ModelValidationException
             ProcessValidationErrors(ex, ChildRepository)
             Return View("Show", New Child())
@@ -463,7 +462,10 @@ Partial Public Class ChildController
         End Try
 
 
-        UpdateChildInformation(childData, c)
+        If Not UpdateChildInformation(childData, c) Then
+            ViewData("ErrorSummary") = "There was an error updating the child. Please review the errors below."
+            Return View("Show", c)
+        End If
 
         Try
 
@@ -1122,7 +1124,7 @@ Partial Public Class ChildController
                              .Age = "0"}
         ' N2 formats with two decimals and group separators under the current culture, so 3.456
         ' becomes "3.46".
-        data.Age = CalculateAge(data.BirthDate.Value).ToString("N2")
+        If data.BirthDate.HasValue Then data.Age = CalculateAge(data.BirthDate.Value).ToString("N2")
 
         Return Json(data, JsonRequestBehavior.AllowGet)
 
