@@ -124,7 +124,7 @@ Public Class ChildEmergencyContactController
 			entity = RepositoryInterface.[New]()
 			PrimaryRepository.SecurityValidations.CancelValidation = False
 			If InlineStyleListing = False Then
-				Return RedirectToAction("Show", New With {.ID = entityRecord.ID, .parentId = parentId})
+				Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
 			Else
 				Return View("Edit", entity)
 			End If
@@ -134,7 +134,7 @@ Public Class ChildEmergencyContactController
 			entity = RepositoryInterface.[New]()
 			PrimaryRepository.SecurityValidations.CancelValidation = False
 			If InlineStyleListing = False Then
-				Return RedirectToAction("Show", New With {.ID = entityRecord.ID, .parentId = parentId})
+				Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
 			Else
 				Return View("Edit", entity)
 			End If
@@ -168,10 +168,10 @@ Public Class ChildEmergencyContactController
 			End If
 		Catch ex As ModelValidation.ModelValidationException
 			ProcessValidationErrors(ex, PrimaryRepository)
-			Return RedirectToAction("Show", New With {.ID = entityRecord.ID, .parentId = parentId})
+			Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
 		Catch ex As Exception
 			ProcessSystemError(ex)
-			Return RedirectToAction("Show", New With {.ID = entityRecord.ID, .parentId = parentId})
+			Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
 		End Try
 	End Function
 
