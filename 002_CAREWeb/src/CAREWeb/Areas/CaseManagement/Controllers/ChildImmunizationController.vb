@@ -62,6 +62,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
 #Region "Update Immmunization"
 
+        <HttpPost>
         Function UpdateImmunization(ID As Integer, ImmunizationCode As String, ChildID As Integer, ImmunizationDate As Date, ExemptStopDate As Date?, ExemptReasonID As Integer, ExemptReasonText As String) As JsonResult
 
             Dim child_immunization As Immunization = ChildImmunizationRepository.ImmunizationRepository.FindByCode(ImmunizationCode)
