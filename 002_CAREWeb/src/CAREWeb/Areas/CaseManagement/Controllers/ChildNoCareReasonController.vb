@@ -32,6 +32,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
         Protected Overrides Sub OnActionExecuted(filterContext As ActionExecutedContext)
             Dim parentID As Integer = filterContext.RouteData.Values("parentId")
+            If parentID = 0 Then
+                parentID = filterContext.HttpContext.Request.QueryString("parentId")
+            End If
             If parentID > 0 Then
                 ViewData("RedFlagStatus") = ChildRepository.RedFlagStatus(parentID)
             Else
