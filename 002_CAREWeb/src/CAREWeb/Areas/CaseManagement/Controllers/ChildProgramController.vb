@@ -94,6 +94,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             cv.AddRange(ChildProgramRepository.CustomPropertiesValidations.ClientSideValidations)
 
             SetClientSideValidations()
+            ViewData("ClientSideValidations").AddRange(cv)
 
             ViewData("parentId") = parentId
 
