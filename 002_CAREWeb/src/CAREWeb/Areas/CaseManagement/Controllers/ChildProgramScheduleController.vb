@@ -131,14 +131,14 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Catch minorError As ModelValidationException 'Validation
                 ProcessValidationErrors(minorError, PrimaryRepository)
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = UpdatedCHildProgramSchedule.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", UpdatedCHildProgramSchedule)
                 End If
             Catch ex As Exception
                 ProcessSystemError(ex)
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = UpdatedCHildProgramSchedule.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", UpdatedCHildProgramSchedule)
                 End If
