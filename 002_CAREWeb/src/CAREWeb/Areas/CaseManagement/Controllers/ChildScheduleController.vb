@@ -67,7 +67,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 newFamilyEmployment = _FamilyEmploymentRepository.Create(newFamilyEmployment)
                 Return RedirectToAction("Show", New With {.FamilyID = newFamilyEmployment.FamilyID, .ID = newFamilyEmployment.ID})
             Catch ex As Exception
-                Return View("Add", New FamilyEmployment)
+                ProcessSystemError(ex)
+                Return View("Add", newFamilyEmployment)
             End Try
         End Function
 
@@ -137,9 +138,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     'Repositories are where schema validations to the forms original table are also checked
                     FamilyEmployment = _FamilyEmploymentRepository.Update(FamilyEmployment)
                 Catch ex As Exception
+                    ProcessSystemError(ex)
+                    Return View("Show", FamilyEmployment)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family employment.  Please review the errors below.")
+                Return View("Show", FamilyEmployment)
             End If
 
 
