@@ -154,6 +154,7 @@ Public Class ChildSchoolController
             ProcessValidationErrors(ex, PrimaryRepository)
             Return View("Add", entityRecord)
         Catch ex As Exception
+            ProcessSystemError(ex)
             Return View("Add", entityRecord)
         End Try
     End Function
@@ -178,7 +179,7 @@ Public Class ChildSchoolController
             PrimaryRepository.SecurityValidations.CancelValidation = False
 
             If (InlineStyleListing = False) Then
-                Return RedirectToAction("Show", New With {.id = entityRecord.ID, .parentId = parentId})
+                Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
             Else
                 Return View("Edit", entityRecord)
             End If
@@ -189,7 +190,7 @@ Public Class ChildSchoolController
             PrimaryRepository.SecurityValidations.CancelValidation = False
 
             If (InlineStyleListing = False) Then
-                Return RedirectToAction("Show", New With {.id = entityRecord.ID, .parentId = parentId})
+                Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
             Else
                 Return View("Edit", entityRecord)
             End If
