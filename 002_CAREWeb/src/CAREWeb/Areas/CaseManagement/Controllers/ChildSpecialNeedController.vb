@@ -197,6 +197,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("HiddenFields") = ChildSpecialNeedRepository.CustomPropertiesValidations.HiddenFields
 
             ViewData("ChildID") = childID
+            ViewData("SpecialNeeds") = CAREDataRepository.SpecialNeeds.OrderBy(Function(n) n.Name)
+            ViewData("Taken") = ChildRepository.ChildSpecialNeeds(childID).Select(Function(c) c.SpecialNeedID).ToArray
 
             'get special need record
             Dim ChildSpecialNeed As ChildSpecialNeed
