@@ -34,6 +34,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             'calculate red flag status
             Dim ChildID As Integer = filterContext.RouteData.Values("parentId")
+            If ChildID = 0 Then ChildID = filterContext.HttpContext.Request.QueryString("parentId")
             If ChildID > 0 Then
                 ViewData("RedFlagStatus") = ChildRepository.RedFlagStatus(ChildID)
             Else
