@@ -99,6 +99,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         ProcessValidationErrors(ex, PrimaryRepository)
         Return View("Add", entityRecordToView)
       Catch ex As Exception
+        ProcessSystemError(ex)
         Return View("Add", entityRecordToView)
       End Try
 
@@ -191,7 +192,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
     Public Function ListContentBySearchQuery(Optional parentId As Integer = 0, Optional query As String = Nothing) As System.Web.Mvc.ActionResult
       ViewData("parentId") = parentId
-      ViewData("query") = query.Split(","c)
+      ViewData("query") = If(query Is Nothing, Nothing, query.Split(","c))
 
       If Me.FamilySpecialistRepository Is Nothing Then
         Me.FamilySpecialistRepository = Me.CAREDataRepository.FamilySpecialistRepository(0)
