@@ -276,7 +276,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Try
                     _FamilyRepository.Entities.SaveChanges()
                 Catch ex As Exception
-
+                    ModelState.AddModelError("message", "There was an error saving the family reminder: " & ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family reminder.  Please review the errors below.")
@@ -307,7 +307,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Try
                     _FamilyCompliance = _FamilyComplianceRepository.Update(_FamilyCompliance)
                 Catch ex As Exception
-
+                    ModelState.AddModelError("message", "There was an error saving the family Compliance: " & ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family Compliance.  Please review the errors below.")
@@ -337,7 +337,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
                     _FamilyComplianceTask = _FamilyComplianceRepository.UpdateFamilyComplianceTask(_FamilyComplianceTask)
                 Catch ex As Exception
-
+                    ModelState.AddModelError("message", "There was an error saving the family Compliance Task: " & ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family Compliance Task.  Please review the errors below.")
