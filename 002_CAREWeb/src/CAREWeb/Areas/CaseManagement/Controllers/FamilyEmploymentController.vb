@@ -195,6 +195,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim obj = From e In CAREDataRepository.Entities.Employers
                       Where e.ID = EmployerID
             Dim employer = obj.FirstOrDefault
+            If employer Is Nothing Then Return Json(Nothing, JsonRequestBehavior.AllowGet)
             Return Json(New With {.name = employer.Name, .indutryID = employer.IndustryTypeID}, JsonRequestBehavior.AllowGet)
         End Function
 
