@@ -74,11 +74,19 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             ' return to the add screen
             ViewData("Mode") = "Add"
+            ViewData("ParentTypes") = ReturnParentTypes(familyID)
+            ViewData("IndustryType") = FamilyEmploymentRepository.FamilyIndustries()
+            ViewData("FamilyID") = familyID
 
             newFamilyEmployment.Family = FamilyRepository.Find(familyID)
 
             'Update the values from our form to the values in our FamilyEmployment Object
             Dim isValid As Boolean = TryUpdateModel(newFamilyEmployment, New String() {"ParentType", "IndustryType", "CompanyName", "Address1", "Address2", "City", "State", "ZipCode", "StartDate", "StopDate", "Notes"}, familyEmploymentData.ToValueProvider)
+
+            If Not isValid Then
+                ModelState.AddModelError("message", "There was an error adding the family employment.  Please review the errors below.")
+                Return View("Add", newFamilyEmployment)
+            End If
 
             Try
                 newFamilyEmployment.ID = Utilities.GetNextID("FamilyEmploymentID")
@@ -90,7 +98,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As Exception
 
-                Return View("Add", New FamilyEmployment)
+                ModelState.AddModelError("message", "There was an error adding the family employment.")
+                Return View("Add", newFamilyEmployment)
 
             End Try
 
@@ -171,11 +180,13 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Try
                     existingEmploymentDate = FamilyEmploymentRepository.Update(existingEmploymentDate)
                 Catch updateEx As Exception
-
+                    ModelState.AddModelError("message", "There was an error updating the family employment.")
+                    Return View("Show", existingEmploymentDate)
                 End Try
 
             Else
                 ModelState.AddModelError("message", "There was an error updating the family employment.  Please review the errors below.")
+                Return View("Show", existingEmploymentDate)
 
             End If
 
