@@ -49,15 +49,15 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             TempData("ShowAdd") = form("ShowAdd")
             Dim newSchedule As FamilyEmploymentSchedule
             Dim employment As FamilyEmployment = _FamilyEmploymentRepository.Find(familyEmploymentID)
-            employment.ScheduleEffectiveDate = form("EffectiveDate")
-            newSchedule = New FamilyEmploymentSchedule With {
-                .FamilyEmploymentID = familyEmploymentID,
-                .EffectiveDate = form("EffectiveDate"),
-                .WeeklyHours = form("WeeklyHours"),
-                .Memo = form("Memo")
-            }
             If _FamilyEmploymentRepository.SecurityValidations.HasAddRights("", 0) Then
                 Try
+                    employment.ScheduleEffectiveDate = form("EffectiveDate")
+                    newSchedule = New FamilyEmploymentSchedule With {
+                        .FamilyEmploymentID = familyEmploymentID,
+                        .EffectiveDate = form("EffectiveDate"),
+                        .WeeklyHours = form("WeeklyHours"),
+                        .Memo = form("Memo")
+                    }
                     newSchedule.ID = Utilities.GetNextID("FamilyEmploymentScheduleID")
                     newSchedule = _FamilyEmploymentRepository.AddFamilyEmploymentSchedule(employment, newSchedule)
                     ViewData("Header") = Header
@@ -66,7 +66,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Catch ex As Exception
                     DisplayNotice(ex.Message.ToString())
                     ViewData("Header") = Header
-                    Return RedirectToAction("Add", New With {.familyEmploymentID = newSchedule.FamilyEmploymentID, .Header = Header})
+                    Return RedirectToAction("Add", New With {.familyEmploymentID = familyEmploymentID, .Header = Header})
                 End Try
             End If
 
@@ -153,7 +153,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     End Try
 
                 Else
-                    ModelState.AddModelError("message", "There was an error updating the family employment schedule.  Please review the errors below.")
+                    DisplayNotice("There was an error updating the family employment schedule.")
                 End If
             End If
 
