@@ -64,7 +64,9 @@ Public Class FamilyEmploymentScheduleDetailController
                 ViewData("FamilyEmploymentScheduleID") = FamilyEmploymentScheduleID
 
             Catch ex As Exception
-
+                DisplayNotice("There was an error creating the schedule detail.  " & ex.Message)
+                ViewData("FamilyEmploymentScheduleID") = FamilyEmploymentScheduleID
+                Return View("Add", RetVal)
             End Try
         End If
         Return View("Show", RetVal)
@@ -130,7 +132,7 @@ Public Class FamilyEmploymentScheduleDetailController
             Try
                 erec = _FamilyEmploymentRepository.UpdateDetail(erec)
             Catch ex As Exception
-
+                DisplayNotice("There was an error updating the schedule detail.  " & ex.Message)
             End Try
         Else
             'handle model state exception
