@@ -126,8 +126,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.FamilyForm
                 DisplayNotice(vEx.Message)
                 returnValue = View("Add", Record)
             Catch ex As Exception
-                ' Any other failure renders Add again with no notice and no ProcessSystemError
-                ' call.
+                'system errors will be logged and handled by the global error handler
+                ProcessSystemError(ex)
+                ' Any other failure renders Add again with the bound record.
                 returnValue = View("Add", Record)
             End Try
 
