@@ -117,7 +117,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.FamilyForm
                 ' the view only through ProcessValidationErrors.
                 returnValue = View("Add", Record)
             Catch ex As Exception
-                ' Any other failure renders Add again without a ProcessSystemError call.
+                'system errors will be logged and handled by the global error handler
+                ProcessSystemError(ex)
                 returnValue = View("Add", Record)
             End Try
 
