@@ -177,6 +177,7 @@ Public Class FamilyIncomeController
         SetClientSideValidations()
 
         Dim createResult As ActionResult
+        Dim created As Boolean = False
 
         ' Record is an Object so that ID is read late-bound on whatever BindModel returns.
         Dim Record = New Object
@@ -203,6 +204,7 @@ Public Class FamilyIncomeController
 
             'Create our record
             Record = RepositoryInterface.Create(Record)
+            created = True
 
             ' Calculation lines are keyed by the income id, so they are saved only once Create has
             ' produced a positive id.
@@ -221,8 +223,19 @@ Public Class FamilyIncomeController
             ProcessValidationErrors(ex, PrimaryRepository)
             createResult = View("Add", Record)
         Catch ex2 As Exception
-            ' Any other failure also redisplays the Add form with the bound values.
-            createResult = View("Add", Record)
+            ' Any other failure reports an error. The Add form is redisplayed with the bound values
+            ' only when the income was not created; otherwise the created record is opened.
+            If created Then
+                DisplayNotice("The income record was created, but its calculation could not be saved.")
+                If InlineStyleListing = False Then
+                    createResult = RedirectToAction("Edit", New With {.id = Record.ID, .parentId = parentId})
+                Else
+                    createResult = View("Show", Record)
+                End If
+            Else
+                ProcessSystemError(ex2)
+                createResult = View("Add", Record)
+            End If
         End Try
 
         Return createResult
@@ -239,7 +252,7 @@ Public Class FamilyIncomeController
         ' the income update itself succeeds.
         SaveFamilyIncomeCalculations(id, form)
 
-        Return MyBase.Update(id, form)
+        Return MyBase.Update(id, form, parentId)
     End Function
 
     ''' <summary>
