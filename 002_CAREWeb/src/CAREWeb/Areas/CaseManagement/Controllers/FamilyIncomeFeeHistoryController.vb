@@ -175,16 +175,18 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         PrimaryRepository.SecurityValidations.CancelValidation = False
       End Try
       FamilyIncomeFeeHistory = tempFamilyIncomeFeeHistory
+      Dim defaultSize As Object = tempFamilyIncomeFeeHistory.Size
+      Dim defaultFeeType As Object = tempFamilyIncomeFeeHistory.FamilyFeeType
 
       FamilyIncomeFeeHistory = BindModel(FamilyIncomeFeeHistory, form)
       ' A user with neither add nor view rights on the fee type cannot set it; the posted value is
       ' dropped.
-      If Not FamilyFeeTypeRights.CanAdd And Not FamilyFeeTypeRights.CanView Then
+      If FamilyFeeTypeRights IsNot Nothing AndAlso (Not FamilyFeeTypeRights.CanAdd And Not FamilyFeeTypeRights.CanView) Then
         FamilyIncomeFeeHistory.FamilyFeeType = Nothing
       End If
 
-      TempData("FamilySizeChanged") = (tempFamilyIncomeFeeHistory.Size <> FamilyIncomeFeeHistory.Size)
-      TempData("FeeTypeChanged") = (tempFamilyIncomeFeeHistory.FamilyFeeType <> FamilyIncomeFeeHistory.FamilyFeeType)
+      TempData("FamilySizeChanged") = (defaultSize <> FamilyIncomeFeeHistory.Size)
+      TempData("FeeTypeChanged") = (defaultFeeType <> FamilyIncomeFeeHistory.FamilyFeeType)
 
       If FamilyIncomeFeeHistory.ID IsNot Nothing And FamilyIncomeFeeHistory.ID = 0 Then
         FamilyIncomeFeeHistory.ID = form.Item("ID")
@@ -214,6 +216,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         TempData("ValidationErrors") = ViewData("ValidationErrors")
         Return View("Add", FamilyIncomeFeeHistory)
       Catch ex As Exception
+        ProcessSystemError(ex)
         Return View("Add", FamilyIncomeFeeHistory)
       End Try
     End Function
@@ -296,7 +299,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
       Dim familyIncomeFeeHistory As CAREData.FamilyIncomeFeeHistory
       Dim FamilyFeeTypeRights As SecurityRight
       Dim newFamilyIncomeFeeHistory As New Object
-      Dim EffectiveDate As Date = IIf((form.Item("EffectiveDate") <> ""), CDate(form.Item("EffectiveDate")), Date.Today)
+      Dim EffectiveDate As Date = If((form.Item("EffectiveDate") <> ""), CDate(form.Item("EffectiveDate")), Date.Today)
 
       ViewData("Mode") = "EditIncome"
       ViewData("parentId") = parentId
@@ -318,7 +321,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         familyIncomeFeeHistory = RepositoryInterface.[New]
         PrimaryRepository.SecurityValidations.CancelValidation = False
         If InlineStyleListing = False Then
-          Return RedirectToAction("Show", New With {.ID = newFamilyIncomeFeeHistory.ID, .parentId = parentId})
+          Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
         End If
         Return View("Edit", familyIncomeFeeHistory)
       Catch ex As Exception
@@ -328,7 +331,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         familyIncomeFeeHistory = RepositoryInterface.[New]
         PrimaryRepository.SecurityValidations.CancelValidation = False
         If InlineStyleListing = False Then
-          Return RedirectToAction("Show", New With {.ID = newFamilyIncomeFeeHistory.ID, .parentId = parentId})
+          Return RedirectToAction("Show", New With {.ID = id, .parentId = parentId})
         End If
         Return View("Edit", familyIncomeFeeHistory)
       End Try
@@ -336,15 +339,15 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
       ' With no prior income record all three change flags are False. Otherwise they compare the
       ' prior record with the raw posted values, before BindModel normalizes them.
       Dim priorIncomeItem As PriorIncomeItem
-      priorIncomeItem = FamilyIncomeFeeHistoryRepository.GetPriorIncome(parentId, CDate(form.Item("EffectiveDate")))
+      priorIncomeItem = FamilyIncomeFeeHistoryRepository.GetPriorIncome(parentId, EffectiveDate)
       If priorIncomeItem Is Nothing Then
         TempData("IncomeChanged") = False
         TempData("FamilySizeChanged") = False
         TempData("FeeTypeChanged") = False
       Else
-        TempData("IncomeChanged") = CBool(DefaultIfEmpty(priorIncomeItem.IncomeTotal, 0) <> (CInt(form.Item("IncomeTotal"))))
+        TempData("IncomeChanged") = CBool(DefaultIfEmpty(priorIncomeItem.IncomeTotal, 0) <> (CInt(DefaultIfEmpty(form.Item("IncomeTotal"), 0))))
         TempData("FamilySizeChanged") = CBool(DefaultIfEmpty(priorIncomeItem.Size, 0) <> (CInt(DefaultIfEmpty(form.Item("Size"), 0))))
-        TempData("FeeTypeChanged") = CBool(priorIncomeItem.FamilyFeeType <> (CInt(form.Item("FamilyFeeType"))))
+        TempData("FeeTypeChanged") = CBool(priorIncomeItem.FamilyFeeType <> (CInt(DefaultIfEmpty(form.Item("FamilyFeeType"), 0))))
       End If
 
       ' BindModel updates and returns the same instance, so familyIncomeFeeHistory also carries
@@ -353,7 +356,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
       newFamilyIncomeFeeHistory = familyIncomeFeeHistory
       newFamilyIncomeFeeHistory = BindModel(newFamilyIncomeFeeHistory, form)
       ' Editing the fee type needs edit or view rights; otherwise the posted value is dropped.
-      If Not FamilyFeeTypeRights.CanEdit And Not FamilyFeeTypeRights.CanView Then
+      If FamilyFeeTypeRights IsNot Nothing AndAlso (Not FamilyFeeTypeRights.CanEdit And Not FamilyFeeTypeRights.CanView) Then
         newFamilyIncomeFeeHistory.FamilyFeeType = Nothing
       End If
 
@@ -505,6 +508,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         maxPercentSystemOptValue = Convert.ToInt32((excdeedMaxpercentResult.MaxPercentage * 100).Value)
       End If
       booIncomeExceeds = booIncomeExceedsMaxPercent
+      Session("IncomeExceeds" & FFEHistory.FamilyID) = booIncomeExceedsMaxPercent
 
       Return Json(New With {.IncomeExcess = booIncomeExceedsMaxPercent, .IncomeExceedsMaxPercent = maxPercentSystemOptValue}, JsonRequestBehavior.AllowGet)
 
@@ -661,6 +665,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
     Public Function GenerateNOA(ByVal familyID As Integer, ByVal EffectiveDate As DateTime,
                                 ByVal NOACategoryCode As String, ByVal TemplateID As Integer, ByVal NewIncomeRecord As Boolean) As JsonResult
       Dim NOA As CAREData.FamilyNOA
+      booIncomeExceeds = CBool(If(Session("IncomeExceeds" & familyID), False))
       ' A TemplateID of 0 means no template was chosen; the repository's template for this family,
       ' date and category is used.
       If TemplateID = 0 Then
