@@ -286,7 +286,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
     Function ListContentBySearchQuery(Optional ByVal parentId As Integer = 0, Optional ByVal query As String = Nothing) As ActionResult
 
       ViewData("parentId") = parentId
-      ViewData("query") = query.Split(",")
+      ViewData("query") = If(query Is Nothing, Nothing, query.Split(","))
 
       Dim customPropertiesQuery As Integer?
       Dim entityRecords As List(Of FamilyDocument)
@@ -398,7 +398,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         entityRecord = FamilyRepository.FamilyDocument(familyDocumentID)
 
         ' Name of the file on the client
-        entityRecord.Filepath = postedFile.FileName
+        entityRecord.Filepath = System.IO.Path.GetFileName(postedFile.FileName)
         entityRecord.DocumentContentType = postedFile.ContentType
 
         ' Total length of the file received 
