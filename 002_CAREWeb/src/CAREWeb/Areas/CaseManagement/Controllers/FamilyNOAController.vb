@@ -212,11 +212,11 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             ' get AppealDate default value
             Dim daysPastNOAAppealDateDays As Integer = _FamilyNOARepository.GetDaysPastNOAAppealDateDays
-            ViewData("AppealDate") = DateAdd(DateInterval.Day, daysPastNOAAppealDateDays, If(FamilyNOA.NOADate <> Date.MinValue, FamilyNOA.NOADate, Date.Today))
             ViewData("AppealDateDays") = daysPastNOAAppealDateDays
 
             FamilyNOA.EntryUserID = _FamilyNOARepository.FindUserID(User.Identity.Name)
             TryUpdateModel(FamilyNOA, familyNOAData.ToValueProvider())
+            ViewData("AppealDate") = DateAdd(DateInterval.Day, daysPastNOAAppealDateDays, If(FamilyNOA.NOADate <> Date.MinValue, FamilyNOA.NOADate, Date.Today))
             Try
                 FamilyNOA.ID = Global.CAREWeb.Utilities.GetNextID("FamilyNOAID")
                 FamilyNOA.FamilyID = familyID
@@ -230,8 +230,14 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 CopyTo(ViewData, TempData)
 
                 Return View("Show", FamilyNOA)
-            Catch
-                Return View("Add", New FamilyNOA)
+            Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
+                ViewData("Mode") = "Add"
+                ViewData("CustomProperties") = _FamilyNOARepository.CustomPropertiesValidations.GetCustomProperties("FamilyNOAEditForm")
+                ViewData("AssignedDocuments") = New List(Of Dropdown)
+                ViewData("TextNotes") = _FamilyNOARepository.FindTemplates()
+                ViewData("UserID") = User.Identity.Name
+                Return View("Add", FamilyNOA)
             End Try
         End Function
 
@@ -261,7 +267,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ProcessValidationErrors(ex, PrimaryRepository)
                 If InlineStyleListing = False Then
                     DisplayNotice(PrimaryRepository.CannotDeleteMessage)
-                    Return RedirectToAction("ListContent", New With {.FamilyID = familyID})
+                    Return RedirectToAction("ListContent", New With {.FamilyID = familyID, .format = _FamilyNOARepository.GetNOATabFormat})
                 Else
                     Return View("Show", FamilyNOA)
                 End If
@@ -623,7 +629,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Function GetActiveChildren(ByVal FamilyID As Integer, ByVal EffectiveDate As Date) As ContentResult
             Dim str As String = ""
             For Each child In _FamilyNOARepository.getActiveChildren(FamilyID, EffectiveDate)
-                str = str & "<option value=""" & child.ID.ToString & """>" & child.Name & "</option>"
+                str = str & "<option value=""" & child.ID.ToString & """>" & HttpUtility.HtmlEncode(child.Name) & "</option>"
             Next
             Return Content(str, "text/html")
         End Function
@@ -633,10 +639,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim NOATemplates As Generic.List(Of CAREData.CopyNOATemplateItem)
             Dim incomecodeRepo As FamilyIncomeFeeHistoryRepository
             NOATemplates = _FamilyNOARepository.NOATemplates(DefaultIfEmpty(FamilyID, 0), NOATypeID, ProgramID, EffectiveDate, Determination, InitialApproval, Change, Recertification, Denied, Terminated, PaymentChange, DelinquentFee, Referral, Ineligibility, ReqRcpt, ReqChange, Checklist, Spanish, Language)
-            incomecodeRepo = _CAREDataRepository.FamilyIncomeFeeHistoryRepository(FamilyID.Value)
+            incomecodeRepo = _CAREDataRepository.FamilyIncomeFeeHistoryRepository(FamilyID.GetValueOrDefault())
             Dim dict As New Dictionary(Of String, String)
             For Each item In NOATemplates
-                item.NOAText = incomecodeRepo.ReplaceIncomeCodes(FamilyID.Value, EffectiveDate, item.NOAText, False)
+                item.NOAText = incomecodeRepo.ReplaceIncomeCodes(FamilyID.GetValueOrDefault(), EffectiveDate, item.NOAText, False)
                 dict.Add(item.NOATemplateID.ToString, item.NOACategory + " | " + item.TemplateType + " | " + item.NOAText + " | " + item.ActionJustificationText)
             Next
             Return Json(New With {.docs = dict, .template = NOATemplates}, JsonRequestBehavior.AllowGet)
@@ -1458,7 +1464,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                             Dim fNOA_DALLAFEN_TALREVAN_ST109 As FamilyNOA_DALLAFEN_TALREVAN_ST109
                             fNOA_DALLAFEN_TALREVAN_ST109 = _FamilyNOARepository.FindDALLAFEN_TALREVAN_ST109(id)
 
-                            Dim DueDate As DateTime = FamilyNOA_DALLAFEN_TALREVAN_ST109Repository.getDALLAFEN_TALREVAN_ST109DueDate(parentId)
+                            Dim DueDate As DateTime = FamilyNOA_DALLAFEN_TALREVAN_ST109Repository.getDALLAFEN_TALREVAN_ST109DueDate(id)
                             ViewData("DueDate") = IIf(DueDate = Nothing, Nothing, DueDate)
                             TryUpdateModel(fNOA_DALLAFEN_TALREVAN_ST109, form.ToValueProvider)
                             Dim fNOA_DALLAFEN_TALREVAN_ST109_New As FamilyNOA_DALLAFEN_TALREVAN_ST109 = _FamilyNOARepository.UpdateDALLAFEN_TALREVAN_ST109(fNOA_DALLAFEN_TALREVAN_ST109)
@@ -1649,7 +1655,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                             Dim fNOA_DALLAFEN_TALREVAN_ST109 As FamilyNOA_DALLAFEN_TALREVAN_ST109
                             fNOA_DALLAFEN_TALREVAN_ST109 = _FamilyNOARepository.FindDALLAFEN_TALREVAN_ST109(id)
 
-                            Dim DueDate As DateTime = FamilyNOA_DALLAFEN_TALREVAN_ST109Repository.getDALLAFEN_TALREVAN_ST109DueDate(parentId)
+                            Dim DueDate As DateTime = FamilyNOA_DALLAFEN_TALREVAN_ST109Repository.getDALLAFEN_TALREVAN_ST109DueDate(id)
                             ViewData("DueDate") = IIf(DueDate = Nothing, Nothing, DueDate)
                             TryUpdateModel(fNOA_DALLAFEN_TALREVAN_ST109, form.ToValueProvider)
                             Dim fNOA_DALLAFEN_TALREVAN_ST109_New As FamilyNOA_DALLAFEN_TALREVAN_ST109 = _FamilyNOARepository.UpdateDALLAFEN_TALREVAN_ST109(fNOA_DALLAFEN_TALREVAN_ST109)
