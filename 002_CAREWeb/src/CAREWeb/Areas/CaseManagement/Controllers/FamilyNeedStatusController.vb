@@ -136,12 +136,14 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ' ID is not bound above, so a zero ID is taken from the posted ID field instead.
             If rec.ID IsNot Nothing And rec.ID = 0 Then rec.ID = form.Item("ID")
 
+            Dim created As Boolean = False
             Try
                 rec = FamilyNeedStatusRepository.Create(rec)
+                created = True
 
                 ' This needs NeedStatus, FamilyMember and Family on the returned record; if one is
-                ' Nothing, the exception goes to the general catch and the Add view is shown after
-                ' the record was already created.
+                ' Nothing, the exception goes to the general catch, which shows the created record
+                ' instead of the Add view.
                 Dim result = New FamilyNeedStatusList_Item With {.ID = rec.ID, .NeedStatusID = rec.NeedStatusID, .NeedStatus = rec.NeedStatus.Name, .FamilyMemberCode = rec.FamilyMember.Code, .PrimaryFirstName = rec.Family.PrimaryFirstName, .PrimaryLastName = rec.Family.PrimaryLastName,
                                                                  .SecondaryFirstName = rec.Family.SecondaryFirstName, .SecondaryLastName = rec.Family.SecondaryLastName, .FamilyMember = rec.FamilyMember.Name, .StatusStartDate = rec.StatusStartDate, .StatusStopDate = rec.StatusStopDate}
 
@@ -161,6 +163,14 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ViewData("ParentList") = FamilyNeedStatusRepository.ParentsList(parentId)
                 Return View("Add", rec)
             Catch ex As Exception
+                ProcessSystemError(ex)
+                If created Then
+                    Dim newId As Integer = rec.ID
+                    If InlineStyleListing = False Then
+                        Return RedirectToAction("Show", New With {.id = newId, .parentId = parentId})
+                    End If
+                    Return View("Show", FamilyNeedStatusRepository.NeedStatusList(parentId).Find(Function(i) i.ID = newId))
+                End If
                 Return View("Add", rec)
             End Try
 
