@@ -111,6 +111,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ProcessValidationErrors(e, PrimaryRepository)
                 Return View("Add", instance)
             Catch e As Exception
+                ProcessSystemError(e)
                 Return View("Add", instance)
             End Try
         End Function
