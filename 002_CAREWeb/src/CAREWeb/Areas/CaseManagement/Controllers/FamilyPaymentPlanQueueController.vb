@@ -243,6 +243,7 @@ Public Class FamilyPaymentPlanQueueController
             'redisplay add form
             Return View("Add", Record)
         Catch ex As Exception
+            ProcessSystemError(ex)
             Return View("Add", Record)
         End Try
 
