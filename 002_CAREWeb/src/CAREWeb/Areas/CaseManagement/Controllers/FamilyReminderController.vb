@@ -139,6 +139,7 @@ Public Class FamilyReminderController
         Try
             lFamilyReviewDate = _FamilyReminderRepository.Find(familyReviewDateID)
         Catch ex As Exception
+            ProcessSystemError(ex)
             lFamilyReviewDate = New FamilyReminder
         End Try
         Return View("Show", lFamilyReviewDate)
