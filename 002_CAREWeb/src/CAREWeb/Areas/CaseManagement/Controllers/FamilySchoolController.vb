@@ -264,10 +264,11 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
         aFamilySchool = FamilySchoolRepository.Create(aFamilySchool)
         ' Redirects to Show using the saved record's FamilyID and ID; any exception re-renders Add
-        ' with an empty record.
+        ' with the entered record.
         Return MyBase.RedirectToAction("Show", New With {.FamilyID = aFamilySchool.FamilyID, .ID = aFamilySchool.ID})
       Catch ex As Exception
-        Return MyBase.View("Add", New FamilySchool)
+        DisplayNotice("There was an error creating the family school.  " & ex.Message)
+        Return MyBase.View("Add", aFamilySchool)
       End Try
 
     End Function
@@ -339,9 +340,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Try
           aFamilySchool = FamilySchoolRepository.Update(aFamilySchool)
         Catch ex As Exception
+          DisplayNotice("There was an error updating the family school.  " & ex.Message)
         End Try
       Else
-        ModelState.AddModelError("message", "There was an error updating the family school.  Please review the errors below.")
+        DisplayNotice("There was an error updating the family school.  Please review the entered values.")
       End If
       Return MyBase.RedirectToAction("Show", New With {.FamilyID = aFamilySchool.FamilyID, .ID = aFamilySchool.ID})
     End Function
