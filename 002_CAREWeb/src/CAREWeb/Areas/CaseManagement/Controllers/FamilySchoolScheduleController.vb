@@ -72,11 +72,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim fs As FamilySchool = _FamilySchoolRepository.Find(familySchoolID)
             Dim fss As New FamilySchoolSchedule With {
                 .FamilySchoolID = familySchoolID,
-                .EffectiveDate = form("EffectiveDate"),
-                .WeeklyHours = form("WeeklyHours"),
                 .Memo = form("Memo")
                 }
             Try
+                fss.EffectiveDate = form("EffectiveDate")
+                fss.WeeklyHours = form("WeeklyHours")
+
                 Dim nextID = Utilities.GetNextID("FamilySchoolScheduleID")
 
                 fss.ID = nextID
@@ -149,7 +150,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     DisplayNotice(ex.Message.ToString())
                 End Try
             Else
-                ModelState.AddModelError("message", "There was an error updating the family school schedule.  Please review the errors below.")
+                DisplayNotice("There was an error updating the family school schedule.")
             End If
 
             ViewData("Mode") = "Edit"
