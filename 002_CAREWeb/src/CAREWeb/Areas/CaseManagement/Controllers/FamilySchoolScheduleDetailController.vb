@@ -32,7 +32,7 @@ Public Class FamilySchoolScheduleDetailController
         ViewData("Thu") = False
         ViewData("Fri") = False
         ViewData("Sat") = False
-        If String.IsNullOrEmpty(ViewData("WeekHours")) Then ViewData("WeekHours") = ""
+        If String.IsNullOrEmpty(ViewData("WeeklyHours")) Then ViewData("WeeklyHours") = ""
         Return View()
     End Function
 
@@ -59,6 +59,8 @@ Public Class FamilySchoolScheduleDetailController
         Try
             lFamilySchoolScheduleDetail = _FamilySchoolRepository.CreateDetail(lFamilySchoolSchedule, lFamilySchoolScheduleDetail)
         Catch ex As Exception
+            DisplayNotice("There was an error creating the schedule detail.  " & ex.Message)
+            Return View("Add", lFamilySchoolScheduleDetail)
         End Try
 
 
@@ -123,6 +125,7 @@ Public Class FamilySchoolScheduleDetailController
                 'get the values from the form which are not protected on the model
                 lFamilySchoolScheduleDetail = _FamilySchoolRepository.UpdateDetail(lFamilySchoolScheduleDetail)
             Catch ex As Exception
+                DisplayNotice("There was an error updating the schedule detail.  " & ex.Message)
             End Try
         Else
             ModelState.AddModelError("message", "There was an error updating the family school.  Please review the errors below.")
