@@ -54,7 +54,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
     End Function
 
     Public Overrides Function Edit(id As Integer) As ProviderATSLogin
-        If ProviderATSLoginSecurityValidations.HasEditRights(CannotAddMessage, 0) Then
+        If ProviderATSLoginSecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             Edit = MyBase.Edit(id)
         Else
             Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
@@ -62,7 +62,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
     End Function
 
     Public Overrides Function Update(record As ProviderATSLogin) As ProviderATSLogin
-        If ProviderATSLoginSecurityValidations.HasEditRights(CannotAddMessage, 0) Then
+        If ProviderATSLoginSecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             Return MyBase.Update(record)
         Else
             Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
@@ -70,7 +70,7 @@ Public Class ProviderATSLoginRepository : Inherits EntityListRepository(Of Provi
     End Function
 
     Public Overrides Function Delete(record As ProviderATSLogin) As Boolean
-        If ProviderATSLoginSecurityValidations.HasDeleteRights(CannotAddMessage, 0) Then
+        If ProviderATSLoginSecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Delete = MyBase.Delete(record)
         Else
             Throw New ModelValidationException(ProviderATSLoginSecurityValidations.ErrorSummary)
