@@ -206,7 +206,7 @@ Public Class FixedPaymentEntryRepository
 		Dim ProcedureParams(0) As SqlParameter
 		ProcedureParams(0) = New SqlParameter("@criUserID", userID)
 		Dim DatabaseUtilities As New DatabaseUtilities(CType(Entities.Connection, System.Data.Entity.Core.EntityClient.EntityConnection))
-		Return CBool(DatabaseUtilities.ExecuteProcedure("sfrmFixedPaymentEntry_ClearResults", ProcedureParams))
+		Return DatabaseUtilities.ExecuteProcedure("sfrmFixedPaymentEntry_ClearResults", ProcedureParams) = 0
 	End Function
 
     Public Function ClearAttendance(ProviderID As Integer?, ChildID As Integer?, StartDate As Date?, StopDate As Date?) As Boolean
