@@ -80,13 +80,17 @@ Public Class ProviderClassroomLogNoteRepository
             Rights.CanAdd = Rights.CanAdd And canAdd
             Rights.CanEdit = Rights.CanEdit And canEdit
             Rights.CanDelete = Rights.CanDelete And canDelete
+            SecurityRight.CanView = SecurityRight.CanView And canView
+            SecurityRight.CanAdd = SecurityRight.CanAdd And canAdd
+            SecurityRight.CanEdit = SecurityRight.CanEdit And canEdit
+            SecurityRight.CanDelete = SecurityRight.CanDelete And canDelete
 
             If canView = False Or canAdd = False Or canEdit = False Or canDelete = False Then
                 SecurityValidations.ErrorSummary = "Security rights for this form have not been granted."
             End If
         End If
 
-        ' Provider results are applied to Rights. This method does not change the returned object.
+        ' Provider results are applied to Rights and to the returned object.
         Return SecurityRight
 
     End Function
