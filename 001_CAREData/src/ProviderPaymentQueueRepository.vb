@@ -57,6 +57,7 @@ Public Class ProviderPaymentQueueRepository
             ' The item is reloaded through Find, so view rights are needed as well. Without them
             ' Find throws CannotViewException.
             Dim providerPaymentItemToDelete As ProviderPaymentQueueItem = Find(providerPaymentQueue.ID)
+            If providerPaymentItemToDelete Is Nothing Then Return False
             Entities.DeleteObject(providerPaymentItemToDelete)
             ' SaveChanges returns a row count, converted to Boolean: 0 rows gives False, any other
             ' count gives True.
