@@ -77,7 +77,7 @@ Public Class CheckRepository
     End Function
 
     Public Function Void(CheckID As Integer, dataSource As Byte) As Boolean
-        If SecurityValidations.HasDeleteRights(CannotViewMessage, 0) Then
+        If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             Return Entities.CheckRegisterVoid(CheckID, dataSource)
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
