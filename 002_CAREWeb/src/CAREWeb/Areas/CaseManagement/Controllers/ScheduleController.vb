@@ -1016,7 +1016,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Function ValidateRMRByScheduleSyncRateBook(ByVal ScheduleId As Integer, ByVal ChildID As Integer, ByVal StartDate As DateTime?, ByVal StopDate As DateTime?) As JsonResult
 
             Dim OverrideRMR As Boolean = (ScheduleRepository.OverrideRMR <> 0)
-            Dim Age As Single = CalculateAge(ChildRepository.Find(ChildID).BirthDate, IIf(IsNothing(StartDate), Date.Today, StartDate))
+            Dim Age As Single = CalculateAge(ChildRepository.Find(ChildID).BirthDate, IIf(IsNothing(StartDate), IIf(IsNothing(StopDate), Date.Today, StopDate), StartDate))
 
             Dim StartDateCheck As DateTime
             If Not IsNothing(StartDate) Then
