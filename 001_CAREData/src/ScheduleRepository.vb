@@ -209,7 +209,7 @@ Public Class ScheduleRepository
 
                             If ScheduleRMRValidator.Validate(record) = True Then
                                 Dim age As Single = Utilities.CalculateAge(ChildRepository.Find(record.ChildID).BirthDate,
-                                                                           CDate(IIf(IsNothing(record.StartDate), Date.Today, record.StartDate)))
+                                                                           CDate(IIf(IsNothing(record.StartDate), IIf(IsNothing(record.StopDate), Date.Today, record.StopDate), record.StartDate)))
                                 Dim validRMRDate2 As Date
                                 If Not IsNothing(record.StartDate) Then
                                     validRMRDate2 = record.StartDate
