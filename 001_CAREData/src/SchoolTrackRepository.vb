@@ -66,9 +66,9 @@ Public Class SchoolTrackRepository
             ValidDataRestrictions = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", DataRestrictionType.Family, UserFamilyID)
             ErrorString = "Family"
         End If
-        ' When both a family and a provider id are set, the provider result overwrites the family
-        ' result.
-        If UserProviderID > 0 Then
+        ' When both a family and a provider id are set, the provider check runs only if the family
+        ' check passed.
+        If UserProviderID > 0 AndAlso ValidDataRestrictions Then
             ValidDataRestrictions = SecurityValidations.CheckUserDataRestrictionRights(UserID, "Delete", DataRestrictionType.Provider, UserProviderID)
             ErrorString = "Provider"
         End If
