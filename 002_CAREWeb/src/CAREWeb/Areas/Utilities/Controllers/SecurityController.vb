@@ -333,9 +333,11 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 entityConnection.Open()
                 command.ExecuteNonQuery()
                 CAREDataRepository.Entities.SaveChanges()
-                entityConnection.Close()
 
             Catch ex As Exception
+                Throw
+            Finally
+                entityConnection.Close()
             End Try
 
         End Sub
