@@ -153,9 +153,10 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 ' session without the user ID.
                 CAREDataRepository.Entities.SaveChanges()
 
-                _CAREEntityConnection.Close()
             Catch ex As Exception
-
+                Throw
+            Finally
+                _CAREEntityConnection.Close()
             End Try
 
         End Sub
