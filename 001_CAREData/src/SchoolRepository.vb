@@ -93,6 +93,7 @@ Public Class SchoolRepository
     End Function
 
     Public Function Search(SchoolID As Integer?, SchoolName As String, StreetAddress As String, City As String) As List(Of SchoolSearch)
+        If Not SecurityValidations.HasViewRights(CannotViewMessage) Then Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         ' Rows with no School_Name are dropped.
         Return Entities.SearchSchool(SchoolID, SchoolName, StreetAddress, City).Where(Function(e) e.School_Name IsNot Nothing).ToList
     End Function
