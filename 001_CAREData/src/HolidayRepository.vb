@@ -100,6 +100,7 @@ Public Class HolidayRepository
     End Sub
 
     Public Sub CreateFedsHolidays(Dates As String, Year As Integer)
+        If Not SecurityValidations.HasAddRights(CannotAddMessage) Then Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         Dim DBU As New DatabaseUtilities(Entities.Connection)
         ' Params(1) declares two elements, indices 0 and 1.
         Dim Params(1) As SqlParameter
