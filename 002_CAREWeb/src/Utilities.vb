@@ -563,7 +563,7 @@ Public Module Utilities
 
                     tempValue = Trim(CStr(tempValue))
 
-                    tempValue = Date.Parse(varValue.ToString)
+                    tempValue = Date.Parse(tempValue.ToString)
 
                 Case 2 ' Boolean
                     Select Case varValue.ToString.ToLower
