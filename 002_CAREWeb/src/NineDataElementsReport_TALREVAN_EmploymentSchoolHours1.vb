@@ -12,15 +12,15 @@ Public Class NineDataElementsReport_TALREVAN_EmploymentSchoolHours1
 
         With Detail
             For dayCount = 1 To 7
-                ' Controls are found by the current culture's WeekdayName text, so their names
-                ' must match it.
-                dayName = WeekdayName(dayCount)
+                ' Controls are found by the English day name of the DayOfWeek value, whatever the
+                ' current culture, so their names must match it.
+                dayName = CType(dayCount - 1, DayOfWeek).ToString()
                 If .Controls("lbl" & dayName).Height > lblHeight Then lblHeight = .Controls("lbl" & dayName).Height
                 If .Controls("txt" & dayName).Height > txtHeight Then txtHeight = .Controls("txt" & dayName).Height
             Next
 
             For dayCount = 1 To 7
-                dayName = WeekdayName(dayCount)
+                dayName = CType(dayCount - 1, DayOfWeek).ToString()
                 .Controls("lbl" & dayName).Height = lblHeight
                 .Controls("txt" & dayName).Height = txtHeight
 
