@@ -9,15 +9,15 @@ Partial Public Class NineDataElementsReport_Default_EmploymentSchoolHours1
 
         With Detail
             For ii = 1 To 7
-                ' Control names must match what WeekdayName returns for the current culture, or
-                ' the lookup fails.
-                sDay = WeekdayName(ii)
+                ' Control names must match the English day name of the DayOfWeek value, whatever
+                ' the current culture, or the lookup fails.
+                sDay = CType(ii - 1, DayOfWeek).ToString()
                 If .Controls("lbl" & sDay).Height > nHeight1 Then nHeight1 = .Controls("lbl" & sDay).Height
                 If .Controls("txt" & sDay).Height > nHeight2 Then nHeight2 = .Controls("txt" & sDay).Height
             Next
 
             For ii = 1 To 7
-                sDay = WeekdayName(ii)
+                sDay = CType(ii - 1, DayOfWeek).ToString()
 
                 .Controls("lbl" & sDay).Height = nHeight1
                 .Controls("txt" & sDay).Height = nHeight2
