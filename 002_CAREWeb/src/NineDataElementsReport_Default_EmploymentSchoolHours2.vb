@@ -15,10 +15,9 @@ Partial Public Class NineDataElementsReport_Default_EmploymentSchoolHours2
 
             '- Find the max height of lbl days and txt days
             For intDay = 1 To 7
-                ' WeekdayName returns the current culture's full day name, which must match the
-                ' control suffixes such as lblMonday. All seven days are visited, so the week's
-                ' start day does not matter.
-                strDay = WeekdayName(intDay)
+                ' The DayOfWeek value gives the English full day name whatever the current culture,
+                ' which must match the control suffixes such as lblMonday. All seven days are visited.
+                strDay = CType(intDay - 1, DayOfWeek).ToString()
                 If .Controls("lbl" & strDay).Height > lblMaxHeight Then
                     lblMaxHeight = .Controls("lbl" & strDay).Height
                 End If
@@ -30,7 +29,7 @@ Partial Public Class NineDataElementsReport_Default_EmploymentSchoolHours2
 
             '- Apply that height to the label and textbox of all days
             For intDay = 1 To 7
-                strDay = WeekdayName(intDay)
+                strDay = CType(intDay - 1, DayOfWeek).ToString()
                 .Controls("lbl" & strDay).Height = lblMaxHeight
                 .Controls("txt" & strDay).Height = txtMaxHeight
             Next
