@@ -17,10 +17,10 @@ Public Class RosterReport_FENRONOR
         If Me.Detail.Controls("txtFamilyName").Height > MaxBoxHeight Then MaxBoxHeight = Me.Detail.Controls("txtFamilyName").Height
         If Me.Detail.Controls("txtBirthDate").Height > MaxBoxHeight Then MaxBoxHeight = Me.Detail.Controls("txtBirthDate").Height
         If Me.Detail.Controls("txtProgCode").Height > MaxBoxHeight Then MaxBoxHeight = Me.Detail.Controls("txtProgCode").Height
-        ' WeekdayName(2) through WeekdayName(6) give Monday to Friday, so the day boxes must stay
-        ' named txt plus that day name or the lookup fails.
+        ' DayOfWeek 1 through 5 give the English names Monday to Friday whatever the current culture,
+        ' so the day boxes must stay named txt plus that day name or the lookup fails.
         For i = 2 To 6
-            WeekDay = WeekdayName(i)
+            WeekDay = CType(i - 1, DayOfWeek).ToString()
             If Me.Detail.Controls("txt" & WeekDay).Height > MaxBoxHeight Then MaxBoxHeight = Me.Detail.Controls("txt" & WeekDay).Height
         Next
 
@@ -28,7 +28,7 @@ Public Class RosterReport_FENRONOR
         '1 = Sunday, but this report starts with Monday
 
         For i = 2 To 6
-            WeekDay = WeekdayName(i)
+            WeekDay = CType(i - 1, DayOfWeek).ToString()
             Me.Detail.Controls("txt" & WeekDay).Height = MaxBoxHeight
         Next
 
