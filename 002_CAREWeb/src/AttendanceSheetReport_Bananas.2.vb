@@ -31,6 +31,8 @@ Partial Public Class AttendanceSheetReport_Bananas
         If Me.Fields("AgencyName").Value IsNot DBNull.Value Then
             ' Example: agency name Northside gives "FOR NORTHSIDE USE ONLY".
             Me.Fields("AgencyUse").Value = "FOR " & UCase(Me.Fields("AgencyName").Value) & " USE ONLY"
+        Else
+            Me.Fields("AgencyUse").Value = String.Empty
         End If
 
         'format zipcode
