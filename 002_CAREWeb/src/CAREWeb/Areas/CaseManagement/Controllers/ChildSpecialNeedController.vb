@@ -50,7 +50,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ChildSpecialNeed = New ChildSpecialNeed
             Catch ex As Exception
                 ProcessSystemError(ex)
-                Return RedirectToAction("Show")
+                Return RedirectToAction("List", New With {.childID = childID})
             End Try
 
             Return View(ChildSpecialNeed)
