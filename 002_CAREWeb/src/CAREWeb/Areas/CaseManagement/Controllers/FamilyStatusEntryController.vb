@@ -41,9 +41,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             FamilyRepository = CAREDataRepository.FamilyRepository(0)
 
-            ' Only the route value is read here, with no query-string fallback. A request that
-            ' carries parentId only in the query string therefore gets False.
+            ' The route value is used first; the query string is read only when it is 0.
             Dim parentid As Integer = filterContext.RouteData.Values("parentId")
+            If parentid = 0 Then parentid = filterContext.HttpContext.Request.QueryString("parentId")
             If parentid > 0 Then
                 ViewData("RedFlagStatus") = FamilyRepository.RedFlagStatus(parentid)
 
