@@ -277,9 +277,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
 
         Protected Overrides Sub OnActionExecuted(filterContext As ActionExecutedContext)
 
-            ' Unlike OnActionExecuting, only the route value is read, so a parentid given only in
-            ' the query string leaves RedFlagStatus False.
+            ' As in OnActionExecuting, the route value is tried first, then the query string.
             Dim providerID As Integer = filterContext.RouteData.Values("parentId")
+            If providerID = 0 Then providerID = filterContext.HttpContext.Request.QueryString("parentId")
             If providerID > 0 Then
                 ' This is set after the action, but before its result runs, so the view still sees
                 ' it.
