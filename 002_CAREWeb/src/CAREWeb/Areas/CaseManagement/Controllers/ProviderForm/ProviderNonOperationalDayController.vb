@@ -167,7 +167,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
         Function NonOpDaysListContentBySearchQuery(Optional ByVal parentId As Integer = 0, Optional ByVal query As String = Nothing) As ActionResult
 
             ViewData("parentId") = parentId
-            ViewData("query") = query.Split(",")
+            ViewData("query") = If(query Is Nothing, Nothing, query.Split(","))
             Dim lstNonOpDays As List(Of ProviderNonOperationalDay)
 
             Try
