@@ -71,7 +71,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
 
         Function ListContentBySearchQuery(Optional parentId As Integer = 0, Optional ByVal query As String = Nothing) As ActionResult
             ViewData("parentId") = parentId
-            ViewData("query") = query.Split(",")
+            ViewData("query") = If(query Is Nothing, Nothing, query.Split(","))
             Dim items As List(Of ProviderDocument)
             Try
                 Dim total As Integer? = 0
@@ -168,7 +168,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 entityRecord = RepositoryInterface.[New]()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = entityRecord.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", entityRecord)
                 End If
@@ -178,7 +178,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 entityRecord = RepositoryInterface.[New]()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = entityRecord.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", entityRecord)
                 End If
