@@ -35,8 +35,8 @@ Public Class FamilyEmploymentScheduleDetailController
         ViewData("Thu") = False
         ViewData("Fri") = False
         ViewData("Sat") = False
-        If String.IsNullOrEmpty(ViewData("WeekHours")) Then
-            ViewData("WeekHours") = ""
+        If String.IsNullOrEmpty(ViewData("WeeklyHours")) Then
+            ViewData("WeeklyHours") = ""
         End If
         Return View()
     End Function
