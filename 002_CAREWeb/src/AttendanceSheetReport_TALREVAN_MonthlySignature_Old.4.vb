@@ -105,6 +105,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature_Old
             ' in days 29 to 31.
             txtDay.Value = ""
             txtDate.Value = ""
+            If iCounter < 30 Then Detail.Controls("Line" & iCounter).Visible = False
 
             ' Only days up to the last day of the month get a weekday and a date, so 28 for a
             ' non-leap February.
