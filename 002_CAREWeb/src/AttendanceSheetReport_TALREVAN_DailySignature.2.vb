@@ -41,6 +41,10 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
             ' Cleared first so days past the month end print blank.
             txtDay.Value = ""
             txtDate.Value = ""
+            Week.Visible = False
+            lblWeek.Visible = False
+            Me.Detail.Controls("Line_" & iDay).Visible = False
+            If iDay <= 30 Then Me.Detail.Controls("Line" & iDay).Visible = False
 
             ' For example, a February 2024 start date gives 29, so days 30 and 31 get no label.
             If iDay <= DatePart(DateInterval.Day, Utilities.LastDayOfMonth(TimesheetStartDate)) Then
