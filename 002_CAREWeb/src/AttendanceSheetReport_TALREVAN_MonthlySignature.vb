@@ -116,6 +116,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
             chkFamilyFee.BackColor = System.Drawing.Color.Transparent
         End If
 
+        LogoImage.Image = Nothing
         ' The Image field may be absent from the data source, so it is checked for Nothing before
         ' DBNull.
         If Me.Fields("Image") IsNot Nothing AndAlso Me.Fields("Image").Value IsNot DBNull.Value Then
@@ -163,9 +164,8 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
         CalDate = CType(Me.txtStartDate.Value, Date)
         StopDate = CType(Me.txtStopDate.Value, Date)
 
-        ' The day count comes from StopDate's month, while the labels use CalDate's month. Both
-        ' dates are expected to fall in the same month.
-        Dim LastDay As Integer = DatePart("d", Utilities.LastDayOfMonth(StopDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
+        ' The day count and the labels both come from CalDate's month.
+        Dim LastDay As Integer = DatePart("d", Utilities.LastDayOfMonth(CalDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1)
         For i = 1 To LastDay
             udtTimesheet(i) = New udtTimesheet
             ' Weekday is 1 for Sunday through 7 for Saturday, so it indexes dayNames directly. The
@@ -198,15 +198,15 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
                 Detail.Controls("Line" & CStr(i)).Visible = False
             End If
 
-            If i <= DateAndTime.DatePart(DateInterval.Day, Utilities.LastDayOfMonth(StopDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) Then
+            If i <= DateAndTime.DatePart(DateInterval.Day, Utilities.LastDayOfMonth(CalDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) Then
 
                 txtDayName.Value = dayNames(DatePart(DateInterval.Weekday, DateSerial(DatePart(DateInterval.Year, CalDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), DatePart(DateInterval.Month, CalDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1), i), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1))
                 txtDateNames.Value = DatePart(DateInterval.Month, CalDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1).ToString() & "/" & i.ToString()
 
                 Dim txtDateWeeks As String = DatePart(DateInterval.Month, CalDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1).ToString() & "/" & i.ToString() & "/" & DatePart(DateInterval.Year, CalDate, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1).ToString()
                 ' The week box and its label appear only on Saturdays.
-                txtWeeks.Visible = CDate(txtDateWeeks).DayOfWeek = DayOfWeek.Saturday
-                lblWeeks.Visible = CDate(txtDateWeeks).DayOfWeek = DayOfWeek.Saturday
+                txtWeeks.Visible = Date.Parse(txtDateWeeks, System.Globalization.CultureInfo.InvariantCulture).DayOfWeek = DayOfWeek.Saturday
+                lblWeeks.Visible = Date.Parse(txtDateWeeks, System.Globalization.CultureInfo.InvariantCulture).DayOfWeek = DayOfWeek.Saturday
 
                 ' Only days 1 to 30 switch between the "Line" and "Line_" pair. Day 31 relies on
                 ' the end-of-month block below.
@@ -223,7 +223,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
             End If
             ' The last day of the month always closes a week, even when it is not a Saturday. This
             ' block runs after the Saturday check and overrides it.
-            If i = DateAndTime.DatePart(DateInterval.Day, Utilities.LastDayOfMonth(StopDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) Then
+            If i = DateAndTime.DatePart(DateInterval.Day, Utilities.LastDayOfMonth(CalDate), FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) Then
                 txtWeeks.Visible = True
                 lblWeeks.Visible = True
                 Detail.Controls("Line_" & CStr(i)).Visible = False
