@@ -69,11 +69,11 @@ Partial Public Class AttendanceSheetReport_TALREVAN_Bridge
             chkPremiumRate.BackColor = Color.Transparent
         End If
 
+        LogoImage.Image = Nothing
         If Me.Fields("Image") IsNot Nothing AndAlso Me.Fields("Image").Value IsNot DBNull.Value Then
             Dim Image As Image
             Dim mybytes = CType(Me.Fields("Image").Value, Byte())
-            ' A byte array of zero or one byte is not decoded; LogoImage then keeps whatever image
-            ' it already holds.
+            ' A byte array of zero or one byte is not decoded; LogoImage then stays empty.
             If mybytes.Length > 1 Then
                 Image = Image.FromStream(New System.IO.MemoryStream(mybytes))
                 LogoImage.Image = Image
