@@ -55,7 +55,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
                 Validator.Validations.Add(New ValidateNotEmpty("StopDate_Criteria", "You must enter a stop date."))
                 Validator.Validations.Add(New ValidateNumeric("ProviderID", "Provider ID must be a numeric value."))
 
-                ViewData("ClientSideValidations").addRange(Validator.ClientSideValidations())
+                ViewData("ClientSideValidations") = Validator.ClientSideValidations()
             End If
 
 
@@ -637,7 +637,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
             Validator.Validations.Add(New ValidateNotEmpty("StopDate_Criteria", "You must enter a stop date."))
             Validator.Validations.Add(New ValidateNumeric("ProviderID", "Provider ID must be a numeric value."))
 
-            ViewData("ClientSideValidations").addRange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             ViewData("StartDate") = DateAdd(DateInterval.Month, -1, FirstDayOfMonth)
             ViewData("StopDate") = DateAdd(DateInterval.Day, -1, FirstDayOfMonth)
