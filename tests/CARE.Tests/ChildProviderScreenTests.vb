@@ -17,7 +17,8 @@ Public Class ChildProviderScreenTests
         site.Fetch(site.Cookies, "/Authentication/Login", SiteFixture.SignInForm(login, SiteFixture.AdminPassword))
     End Sub
 
-    ''' <summary>J003: a child is added to a family (a missing birth date refused), found by the search and updated.</summary>
+    ''' <summary>J003: a child is added to a family (a missing birth date refused), found by the search and updated (a first
+    ''' enrolment date that is no date refused).</summary>
     <Fact>
     Public Sub ChildIsAddedToAFamilyFoundAndUpdated()
         Dim familyID = ChildProviderData.NewFamily()
@@ -32,6 +33,7 @@ Public Class ChildProviderScreenTests
         Dim found = Site.GetPage("/CaseManagement/Child/Search?showTerminated=2&childName=" & name)
         Assert.Contains("/CaseManagement/Child/Show/" & childID & """", found)
 
+        Assert.DoesNotContain("successfully updated", Site.Post("/CaseManagement/Child/Update/" & childID, ChildProviderData.ChildFields(familyID, name & "x", "03/04/2021").Concat({"FirstEnrolled", "02/30/2021"}).ToArray()))
         Dim updated = Site.Post("/CaseManagement/Child/Update/" & childID, ChildProviderData.ChildFields(familyID, name & "x", "03/04/2021"))
         Assert.Contains("The child was successfully updated!", updated)
         Using db As New CAREEntities

@@ -1027,7 +1027,8 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>An income/fee record added from its form (InitialStateMedian posted as one value) shows its fee for the family's
-    ''' schedule and size once an income is added under it; changed to size 4 and recertification, it shows the size-4 fee.</summary>
+    ''' schedule and size once an income is added under it; changed to size 4 and recertification (its income total left blank,
+    ''' under an earlier record), it shows the size-4 fee.</summary>
     <Fact>
     Public Sub IncomeFeeRecordIsAddedAndChangedWithItsFee()
         Dim id = AddFamily("Inc" & TestData.UniqueText())
@@ -1049,7 +1050,8 @@ Public Class FamilyScreenTests
         Sql("INSERT INTO ""tlnkFamilyIncome"" (""IncomeFeeID"", ""IncomeSourceID"", ""IncomeAmount"") VALUES (" & record & ", " & source & ", 2500)")
         Assert.Contains("full-time fee 5.0000, part-time fee 3.0000", Site.GetPage(path & "Show/" & record))
 
-        form(13) = "4" : form(23) = "False"
+        AddIncomeRecord(id, "2025-01-01", 100)
+        form(3) = "" : form(13) = "4" : form(23) = "False"
         Assert.Contains("full-time fee 7.0000, part-time fee 4.0000", Site.Post(path & "Update/" & record, form))
         Assert.Equal("4 False", Sql("SELECT ""Size"" || ' ' || initcap(""InitialStateMedian""::text) FROM ""tblFamilyIncomeFeeHistory"" WHERE ""IncomeFeeID"" = " & record))
     End Sub

@@ -252,7 +252,10 @@ Public Class ReportsATests
     Public Sub J105_AttendanceHistory()
         Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "02/28/2026"}
         AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "5.0000")
-        AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria), "08:00 AM-04:00 PM", "Ill", "13.0000")
+        Dim payment = Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria)
+        AssertPdf(payment, "08:00 AM-04:00 PM", "Ill", "13.0000")
+        ' The calculation line prints its payment type (drawn after its total).
+        Assert.Contains("1234.5600 Care " & T, Texts(payment))
     End Sub
 
     ''' <summary>April submitted on the attendance screen, 8 hours a weekday but an absence on the 8th: the payment entry
