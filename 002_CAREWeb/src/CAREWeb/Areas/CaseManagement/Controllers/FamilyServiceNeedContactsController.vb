@@ -62,6 +62,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
       End If
       Return entityRecord
     End Function
+    <HttpPost>
     Function DeleteDetail(id As Integer) As JsonResult
       Dim detailRecord As FamilyServiceNeedContact = FamilyServiceNeedContactsRepository.Find(id)
 
