@@ -109,6 +109,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ProcessValidationErrors(ex, Me.PrimaryRepository)
                 Return View("Add", entityRecord)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", entityRecord)
 
             End Try
@@ -226,6 +227,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         ''' </summary>
         ''' <param name="id">Detail Id</param>
         ''' <returns></returns>
+        <HttpPost()>
         Public Function DeleteDetail(ByVal id As Integer) As JsonResult
             Dim detail As FamilyServiceNeedScheduleDetail = FamilyServiceNeedScheduleRepository.FindDetail(id)
             Dim section As Boolean = FamilyServiceNeedScheduleRepository.DeleteDetail(detail)
@@ -313,7 +315,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 _8501EffectiveDate = Utilities.ReplaceValue(_8501EffectiveDate, DateTime.MinValue, Nothing)
             End If
 
-            If _8501EffectiveDate = DateTime.MinValue OrElse form("EffectiveDate") Is Nothing OrElse form("EffectiveDate") >= _8501EffectiveDate Then
+            If _8501EffectiveDate = DateTime.MinValue OrElse String.IsNullOrEmpty(form("EffectiveDate")) OrElse form("EffectiveDate") >= _8501EffectiveDate Then
                 Try
                     If isCopy = 1 Then
                         need.FamilyServiceNeedID = FamilyServiceNeedID
@@ -410,7 +412,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                         Next
                     End If
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Else
                 Throw New CAREData.ModelValidation.ModelValidationException("This family's information has been locked as of " & _8501EffectiveDate.ToString().Replace("12:00:00 AM", "") & ". Please contact a system administrator to unlock the family's record.")
