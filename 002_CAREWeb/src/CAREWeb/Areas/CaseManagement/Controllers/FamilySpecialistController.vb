@@ -83,6 +83,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             'Create 'New' record and update with form values
             Dim newRecord = New Object
             Dim hasredFlags As Integer?
+            Dim updatePrimary As Action = Nothing
 
             ' If creating the blank record fails validation, the errors are recorded and creation
             ' is retried with validation suspended, so the Add view still has a record to show.
@@ -116,7 +117,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             End If
 
             ' This checks the form checkbox, not the record, so an auto-selected primary from
-            ' above does not pass through the swap below. The swap runs before the new record is
+            ' above does not pass through the swap below. The swap runs once the new record is
             ' saved.
             If GetCheckboxValue(form("primaryspecialist")) Then
 
@@ -129,13 +130,14 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     End If
                     ' Called with the family, the newly chosen specialist and the previous
                     ' primary.
-                    FamilyRepository.UpdateSpecialist(parentId, currentSpecialistID, CurrentPrimarySpecialist)
+                    updatePrimary = Sub() FamilyRepository.UpdateSpecialist(parentId, currentSpecialistID, CurrentPrimarySpecialist)
                 End If
 
             End If
 
             Try
                 newRecord = RepositoryInterface.Create(newRecord)
+                If updatePrimary IsNot Nothing Then updatePrimary()
 
                 ' For full-page listings this redirects to Show with a notice; for inline listings
                 ' it renders Show directly.
@@ -150,6 +152,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ProcessValidationErrors(ex, PrimaryRepository)
                 Return View("Add", newRecord)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", newRecord)
             End Try
 
@@ -170,7 +173,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Public Overrides Function Update(id As Integer, form As System.Web.Mvc.FormCollection, Optional parentId As Integer = 0) As System.Web.Mvc.ActionResult
             TempData("DisplayStatus") = form("DisplayStatus")
 
-            ' The same primary swap as in Create runs before the base update saves the record.
+            Dim updatePrimary As Action = Nothing
+            ' The same primary swap as in Create runs after the base update saves the record.
             If GetCheckboxValue(form("primaryspecialist")) Then
 
                 Dim CurrentPrimarySpecialist = FamilySpecialistRepository.PrimarySpecialist(parentId)
@@ -180,12 +184,16 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     If (FamilyRepository Is Nothing) Then
                         FamilyRepository = CAREDataRepository.FamilyRepository(0)
                     End If
-                    FamilyRepository.UpdateSpecialist(parentId, currentSpecialistID, CurrentPrimarySpecialist)
+                    updatePrimary = Sub() FamilyRepository.UpdateSpecialist(parentId, currentSpecialistID, CurrentPrimarySpecialist)
                 End If
 
             End If
 
-            Return MyBase.Update(id, form, parentId)
+            Dim result = MyBase.Update(id, form, parentId)
+            ' Only when the base update saved the record: a refused update leaves its edit pending,
+            ' which the swap's SaveChanges would otherwise write.
+            If updatePrimary IsNot Nothing AndAlso Not _CAREContext.ObjectStateManager.GetObjectStateEntries(Global.System.Data.Entity.EntityState.Added Or Global.System.Data.Entity.EntityState.Modified Or Global.System.Data.Entity.EntityState.Deleted).Any() Then updatePrimary()
+            Return result
         End Function
 
         Public Function CheckSpecialistStatus(ByVal specialistID As Integer) As JsonResult
