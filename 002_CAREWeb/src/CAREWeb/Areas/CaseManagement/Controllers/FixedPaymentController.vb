@@ -90,6 +90,7 @@ Public Class FixedPaymentController
             ProcessValidationErrors(ex, PrimaryRepository)
             Return View("Add", entityRecord)
         Catch ex As Exception
+            ProcessSystemError(ex)
             Return View("Add", entityRecord)
         End Try
     End Function
