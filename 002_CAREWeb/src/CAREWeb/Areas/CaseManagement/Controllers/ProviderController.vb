@@ -242,7 +242,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateZipCode("CriteriaZipCode_Provider", "You must enter a 5 or 9 digit zipcode."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidatePhone("CriteriaPhoneNumber_Provider", "You must enter a valid phone number."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidatePhone("CriteriaCellPhoneNumber_Provider", "You must enter a valid cell phone number."))
-            ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             Return View("_Search")
         End Function
@@ -250,7 +250,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         Public Function ShowProviderTrustline() As ActionResult
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNumeric("SecondaryID", "You must enter a numeric value for Secondary ID."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNumeric("Criteria_ProviderID", "You must enter a numeric value for Provider ID."))
-            ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             Return View("_Search_Trustline")
         End Function
@@ -676,15 +676,25 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim provider As Provider
             Try
                 provider = ProviderRepository.Find(id)
-            Catch ex As Exception
+            Catch ex As CAREData.ModelValidation.ModelValidationException
+                ProcessValidationErrors(ex, ProviderRepository)
                 provider = New Provider()
+                Return View(provider)
+            Catch ex As Exception
+                ProcessSystemError(ex)
+                provider = New Provider()
+                Return View(provider)
             End Try
-            provider.RateBookID = CInt(If(value.Length > 0, value(0), Nothing))
+            provider.RateBookID = If(value.Length > 0 AndAlso value(0) <> "", CInt(value(0)), CType(Nothing, Integer?))
             ProviderRepository.UpdateRateBook(provider)
             If RateBookRepository Is Nothing Then RateBookRepository = CAREDataRepository.RateBookRepository
 
-            ViewData("Description") = RateBookRepository.RateBookDetail_Description(CInt(provider.RateBookID), 0)
-            ViewData("EffectiveDate") = RateBookRepository.RateBook_EffectiveDate(CInt(ViewData("Description")(0).RateBookDetailDescriptionID), provider.RateBookID, 0)
+            ViewData("Description") = RateBookRepository.RateBookDetail_Description(CInt(If(provider.RateBookID, 0)), 0)
+            If ViewData("Description").Count > 0 Then
+                ViewData("EffectiveDate") = RateBookRepository.RateBook_EffectiveDate(CInt(ViewData("Description")(0).RateBookDetailDescriptionID), provider.RateBookID, 0)
+            Else
+                ViewData("EffectiveDate") = New List(Of SelectListItem)
+            End If
             Return View(provider)
         End Function
         Function SaveRateBook(ByVal id As Integer, ByVal RateBookID As Integer?, ByVal SelectedDescriptionID As Integer) As JsonResult
@@ -693,6 +703,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 provider = ProviderRepository.Find(id)
             Catch ex As Exception
                 provider = New Provider()
+                Return Json(New With {.selectedDescriptionID = SelectedDescriptionID, .RateBookID = RateBookID, .[error] = ex.Message}, JsonRequestBehavior.AllowGet)
             End Try
             provider.RateBookID = RateBookID
             ProviderRepository.UpdateRateBook(provider)
