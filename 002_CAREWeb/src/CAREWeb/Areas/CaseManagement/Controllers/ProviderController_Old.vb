@@ -85,6 +85,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     TempData("notice") = "The provider was successfully created!"
                     Return RedirectToAction("Show", New With {.id = newProvider.ID})
                 Catch vEx As ModelValidation.ModelValidationException
+                    ProcessValidationErrors(vEx, ProviderRepository)
                     Return View("New", newProvider)
                 Catch ex As Exception
                     ProcessSystemError(ex)
@@ -156,7 +157,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 newProvider = New Provider
             Catch ex As Exception
                 ProcessSystemError(ex)
-                Return RedirectToAction("Show")
+                Return RedirectToAction("Show", New With {.id = 0})
             End Try
 
             Return View(newProvider)
@@ -208,9 +209,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Return View("Show", New Provider)
             End Try
 
-            ' The bind result is not checked, so only the exceptions from Update decide which view
-            ' is returned.
-            Call UpdateProviderInformation(providerData, provider)
+            ' A failed bind returns to the Show view with its errors; otherwise the exceptions from
+            ' Update decide which view is returned.
+            If Not UpdateProviderInformation(providerData, provider) Then
+                ViewData("ErrorSummary") = "There was an error updating the provider. Please review the errors below."
+                Return View("Show", provider)
+            End If
 
             Try
                 ProviderRepository.Update(provider, Nothing)
