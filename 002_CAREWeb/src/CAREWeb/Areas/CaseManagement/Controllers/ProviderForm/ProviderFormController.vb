@@ -178,6 +178,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
             Try
                 Dim entity = ProviderRequestForDocumentationRepository.Find(id)
                 ProviderRequestForDocumentationRepository.UpdateDocuments(id, assignedDocuments)
+                ViewData("AssignedDocuments") = ProviderRequestForDocumentationRepository.RequiredDocuments(id, True)
+                ViewData("UnassignedDocuments") = ProviderRequestForDocumentationRepository.RequiredDocuments(id, False)
                 Return View("RequiredDocumentSelector")
             Catch ex As Exception
                 ' Error
