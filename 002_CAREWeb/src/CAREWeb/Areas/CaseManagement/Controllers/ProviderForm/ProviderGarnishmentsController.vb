@@ -171,6 +171,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 ProcessValidationErrors(ex, PrimaryRepository)
                 Return View("Add", newEntity)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", newEntity)
             End Try
         End Function
@@ -194,7 +195,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 updateRecord = RepositoryInterface.New()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = updateRecord.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", updateRecord)
                 End If
@@ -204,7 +205,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 updateRecord = RepositoryInterface.New()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = updateRecord.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", updateRecord)
                 End If
