@@ -96,6 +96,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
         ''' <summary>
         ''' Echoes back the requested status. With DenyGet, a GET request to this action is refused.
         ''' </summary>
+        <HttpPost>
         Function UpdateMessageViewStatus(ByVal id As Integer, ByVal viewed As Boolean) As JsonResult
             Dim providerLogNote As ProviderLog = ProviderLogNotesRepository.Find(id)
             providerLogNote.Viewed = viewed
@@ -116,7 +117,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
 
             ' The query is a comma-separated string. The view gets the split terms, while
             ' ListByQuery gets the whole string.
-            ViewData("query") = query.Split(",")
+            ViewData("query") = If(query, String.Empty).Split(",")
 
             ' Created on first use for provider 0. The specialist check itself uses parentId.
             If ProviderRepository Is Nothing Then
