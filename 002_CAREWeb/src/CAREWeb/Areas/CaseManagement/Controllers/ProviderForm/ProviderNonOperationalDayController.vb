@@ -123,6 +123,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                             record = ProviderNonOperatinalDayRepository.CreateNonOpDays(record)
                         End If
                     End If
+                Else
+                    Return View("Add", record)
                 End If
 
                 If Me.InlineStyleListing = False Then
@@ -136,6 +138,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 ProcessValidationErrors(ex, PrimaryRepository)
                 Return View("Add", record)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", record)
             End Try
 
@@ -241,6 +244,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 ProviderNonOperatinalDayRepository.CheckSecurityRights()
             Catch ex As ModelValidationException
                 ProcessValidationErrors(CType(ex, Exception), ProviderNonOperatinalDayRepository)
+                DisplayNotice(ex.Message)
+                Return View("Error")
             End Try
 
             Return View()
