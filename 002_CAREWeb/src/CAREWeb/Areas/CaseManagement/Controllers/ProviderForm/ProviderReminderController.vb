@@ -199,6 +199,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 ' values stay on screen.
                 Return View("Add", entityRecord)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 ViewData("ComplianceTaskError") = True
 
                 Return View("Add", entityRecord)
@@ -276,9 +277,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 PrimaryRepository.SecurityValidations.CancelValidation = False
 
                 If (InlineStyleListing = False) Then
-                    ' dbProviderReminder is a fresh record here, so the redirect uses its ID, not
-                    ' the requested id.
-                    Return RedirectToAction("Edit", New With {.id = dbProviderReminder.ID, .parentId = parentId})
+                    ' dbProviderReminder is a fresh record here, so the redirect uses the
+                    ' requested id, not its ID.
+                    Return RedirectToAction("Edit", New With {.id = id, .parentId = parentId})
                 Else
 
                     Return View("Edit", dbProviderReminder)
@@ -294,7 +295,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 PrimaryRepository.SecurityValidations.CancelValidation = False
 
                 If (InlineStyleListing = False) Then
-                    Return RedirectToAction("Edit", New With {.id = dbProviderReminder.ID, .parentId = parentId})
+                    Return RedirectToAction("Edit", New With {.id = id, .parentId = parentId})
                 Else
 
                     Return View("Edit", dbProviderReminder)
