@@ -925,7 +925,7 @@ Public Class ChildProviderScreenTests
                     Assert.Contains("Overlapping Days and/ or times have been entered.", row("11:00", "13:00", "Tuesday"))
                     Assert.Contains("successfully updated", row("11:00", "13:00", "Wednesday"))
                 End Sub)
-            Site.GetPage("/CaseManagement/Schedule/" & scheduleID & "/Enrollment/SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
+            Site.Fetch(Site.Cookies, "/CaseManagement/Schedule/" & scheduleID & "/Enrollment/SaveScheduleChanges/0", "RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
             ChildProviderData.WithOption("ScheduleAgeBracket", "1",
                 Sub() Assert.Contains("The child will turn age 7 on 1/2/2027.", Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID)))
             ChildProviderData.WithOption("SyncScheduleRateBook", "1",

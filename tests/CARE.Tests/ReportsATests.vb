@@ -143,7 +143,7 @@ Public Class ReportsATests
         Dim route = "/CaseManagement/Schedule/" & schedule & "/Enrollment/"
         Site.Post(route & "0/Create/C" & T, "ScheduleID", schedule.ToString(), "PaymentTypeID", Sql("SELECT ""PaymentTypeID"" FROM ""tlkpPaymentType"" WHERE ""PaymentTypeCode"" = 'C" & T & "'").ToString(),
                   "ProgramID", Prog.ToString(), "StartTime", "08:00", "StopTime", "16:00", "Hours", "8", "WeeklyHours", "24", "FullTimeRate", "50", "Monday", "true", "Wednesday", "true", "Friday", "true")
-        Site.GetPage(route & "SaveScheduleChanges/0?RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
+        Site.Fetch(Site.Cookies, route & "SaveScheduleChanges/0", "RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
         Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill'")
         Dim up = Sql("SELECT coalesce(min(""AbsenceTypeID""), 0) FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'No show'")
         If up = 0 Then up = Sql("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"", ""AbsenceTypeCode"", ""Excused"", ""AbsenceTypeInactive"") VALUES ('No show', 'N', false, false) RETURNING ""AbsenceTypeID""")

@@ -336,6 +336,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Catch ex As Exception
 
+                ProcessSystemError(ex)
+
                 Return View("Add", saveScheduleDetail)
 
             End Try
@@ -921,6 +923,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         ''' onto the schedule. Only ModelValidationException is caught; any other error propagates.
         ''' The returned msg holds either the success text or the validation message.
         ''' </summary>
+        <HttpPost>
         Function SaveScheduleChanges(parentId As Integer?, ScheduleDetailView As Integer, RegularCertificateNotes As String, VacationCertificateNotes As String, ScheduleAlerts As String) As JsonResult
             Dim Err As String
 
