@@ -123,7 +123,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
                 ' name and task selection on screen.
                 Return View("Add", ScheduleCompliance)
             Catch ex As Exception
-                ' Other failures also re-render Add, but without any message.
+                ' Other failures are reported as system errors and also re-render Add.
+                ProcessSystemError(ex)
                 Return View("Add", ScheduleCompliance)
             End Try
 
@@ -153,8 +154,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
             Dim ScheduleCompliance As Object = New Object()
 
             Try
-                ' If loading fails, a blank record is created with validation cancelled, and its
-                ' ID is used for the redirect back to Edit.
+                ' If loading fails, a blank record is created with validation cancelled, and the
+                ' requested id is used for the redirect back to Edit.
                 ScheduleCompliance = RepositoryInterface.Find(id)
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, PrimaryRepository)
@@ -162,7 +163,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
                 ScheduleCompliance = RepositoryInterface.New()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Edit", New With {.id = ScheduleCompliance.ID, .parentId = parentId})
+                    Return RedirectToAction("Edit", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", ScheduleCompliance)
                 End If
@@ -172,7 +173,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
                 ScheduleCompliance = RepositoryInterface.New()
                 PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Edit", New With {.id = ScheduleCompliance.ID, .parentId = parentId})
+                    Return RedirectToAction("Edit", New With {.id = id, .parentId = parentId})
                 Else
                     Return View("Edit", ScheduleCompliance)
                 End If
