@@ -161,6 +161,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
                 ViewData.Item("AssignedDocuments") = New List(Of Dropdown)
                 Return View("Add", entityRecord)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 ViewData.Item("AssignedDocuments") = New List(Of Dropdown)
                 Return View("Add", entityRecord)
             End Try
@@ -253,6 +254,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
             Try
                 Dim certificate As Certificate = Me.ScheduleNOACertificateRepository.Find(id)
                 Me.ScheduleNOACertificateRepository.UpdateDocuments(id, assigneddocument, parentID)
+                ViewData.Item("AssignedDocuments") = Me.ScheduleNOACertificateRepository.RequiredDocuments(id, True)
+                ViewData.Item("UnassignedDocuments") = Me.ScheduleNOACertificateRepository.RequiredDocuments(id, False)
                 Return View("RequiredDocumentSelector")
             Catch ex As Exception
                 ' Failures are shown inside the selector view instead of leaving the page.
