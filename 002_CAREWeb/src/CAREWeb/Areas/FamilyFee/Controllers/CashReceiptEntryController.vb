@@ -625,6 +625,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     ProgramID = item.ProgramID
                     ProviderID = item.ProviderID
                 Catch ex As Exception
+                    ModelState.AddModelError("message", ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error adding the cash receipt.  Please review the errors below.")
@@ -658,6 +659,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                 Try
                     item = _CashReceiptEntryRepository.Create(item)
                 Catch ex As Exception
+                    Return False
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error adding the cash receipt.  Please review the errors below.")
@@ -708,6 +710,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                 Try
                     item = _CashReceiptEntryRepository.Update(item)
                 Catch ex As Exception
+                    ModelState.AddModelError("message", ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the cash receipt.  Please review the errors below.")
@@ -753,6 +756,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     NewCashReceiptID = item.ID
                     WasInserted = True
                 Catch ex As Exception
+                    Throw
                 End Try
             Else
                 If AppliedAmount = 0 Then
@@ -760,6 +764,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                         _CashReceiptEntryRepository.RemoveEntry(FamilyID, ReferenceNo, PaymentAmount, InvoiceID, ProgramID, ProviderID)
                         ' Need to delete the record
                     Catch ex As Exception
+                        Throw
                     End Try
 
                 Else
@@ -775,6 +780,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                         NewCashReceiptID = item.ID
 
                     Catch ex As Exception
+                        Throw
                     End Try
                 End If
             End If
