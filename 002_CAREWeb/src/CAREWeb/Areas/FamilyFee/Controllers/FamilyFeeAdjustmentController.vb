@@ -60,7 +60,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             ' The default start is the first day of last month. For example, 3/15 becomes 3/1,
             ' then 2/1.
             ViewData("StartDate") = Global.CAREWeb.Utilities.FirstDayOfMonth(Date.Today).AddMonths(-1)
-            ViewData("StopDate") = Global.CAREWeb.Utilities.LastDayOfMonth(Date.Today).AddMonths(-1)
+            ViewData("StopDate") = Global.CAREWeb.Utilities.LastDayOfMonth(Date.Today.AddMonths(-1))
             Return View()
         End Function
 
@@ -83,6 +83,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                                                                                    DefaultIfEmpty(specialistID, 0),
                                                                                    DefaultIfEmpty(providerID, 0),
                                                                                    variable)
+            ' Calculate passes on the procedure's return code, 0 (False) when it ran, so Not gives success.
             Return Json(New With {.result = Not IsCalculated})
         End Function
 
