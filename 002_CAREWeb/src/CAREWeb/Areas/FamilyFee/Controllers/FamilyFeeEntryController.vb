@@ -147,7 +147,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                                                                            "FamilyFeeEntrySummary", 1, _
                                                                            pageSize, 9, "FamilyFeeEntry", _
                                                                            "ShowDetailPage", _
-                                                                           New With {.Page = -1, divisionID, familyID, childID, startDate, stopDate, programID, specialistID, providerID}, _
+                                                                           New With {.Page = -1, divisionID, familyID, childID, startDate, stopDate, programID, specialistID, providerID, previouslyBilled}, _
                                                                            True, totalCount.Value)
 
             Dim grandtotal As Decimal = 0
@@ -183,7 +183,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                                                                            "FamilyFeeEntrySummary", Page.Value, _
                                                                            pageSize, 9, "FamilyFeeEntry", _
                                                                            "ShowDetailPage", _
-                                                                           New With {.Page = -1, divisionID, familyID, childID, startDate, stopDate, programID, specialistID, providerID}, _
+                                                                           New With {.Page = -1, divisionID, familyID, childID, startDate, stopDate, programID, specialistID, providerID, previouslyBilled}, _
                                                                            False, 0)
 
             Dim grandtotal As Decimal = 0
@@ -299,6 +299,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     DisplayNotice(ex.Message) 'Add error message
                     Return View("Add", fam)
                 Catch ex As Exception
+                    DisplayNotice(ex.Message) 'Add error message
                     Return View("Add", fam)
                 End Try
             Else
@@ -322,7 +323,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StartDate_listItem", "A valid date is required for the start date."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StopDate_listItem", "A valid date is required for the stop date."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDateRange("StartDate_listItem", "StopDate_listItem", "Stop date must be on or after start date."))
-            ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             Dim model As FamilyFeeEntry = _FamilyFeeEntryRepository.Find(familyFeeEntryID)
             ViewData("ProviderName") = PopulateProviderName(model.ProviderID).Content
@@ -354,7 +355,8 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                 Try
                     fam = _FamilyFeeEntryRepository.Update(fam)
                 Catch ex As Exception
-
+                    ModelState.AddModelError("message", "There was an error updating the family fee.  " & ex.Message)
+                    DisplayNotice(ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family fee.  Please review the errors below.")
@@ -376,9 +378,9 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateInteger("ProviderID", "A valid provider ID is required."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StartDate_FFClassroom", "A valid service start date is required."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StopDate_FFClassroom", "A valid service stop date is required."))
-            Validator.Validations.Add(New ModelValidation.Validations.ValidateDateRange("StartDate_FFClassroom", "StopDate", "The service stop date must be on or after the service start date."))
+            Validator.Validations.Add(New ModelValidation.Validations.ValidateDateRange("StartDate_FFClassroom", "StopDate_FFClassroom", "The service stop date must be on or after the service start date."))
 
-            ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             ViewData("DivisionID") = DivisionID
             ViewData("FamilyID") = FamilyID
@@ -402,7 +404,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateInteger("ChildID_subform", "A valid child ID is required."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StartDate_subform", "A valid date is required for the start date."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("StopDate_subform", "A valid date is required for the stop date."))
-            Validator.Validations.Add(New ModelValidation.Validations.ValidateDateRange("StartDate_subform", "StopDate", "Stop date must be on or after start date."))
+            Validator.Validations.Add(New ModelValidation.Validations.ValidateDateRange("StartDate_subform", "StopDate_subform", "Stop date must be on or after start date."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("ProgramID_subform", "You must select a Program."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("CareTimeID", "You must select a Care Time."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("RateTypeID", "You must select a Rate Type."))
@@ -411,7 +413,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Validator.Validations.Add(New ModelValidation.Validations.ValidateCurrency("Total", "The totals must be a numeric value."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("ChildID_subform", "You must select a Child."))
             Validator.Validations.Add(New ModelValidation.Validations.ValidateNotEmpty("FamilyID_subform", "You must select a Family."))
-            ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             ViewData("UserID") = _FamilyFeeEntryRepository.UserID
 
