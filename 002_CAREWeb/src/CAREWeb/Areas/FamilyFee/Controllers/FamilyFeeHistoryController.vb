@@ -246,14 +246,14 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             Dim summaryData = _FamilyFeeHistoryRepository.ReturnSummary(divisionID, familyID, invoiceID, startDate, stopDate, dataSource, Utilities.DefaultIfEmpty(balanceType,
                 0), Utilities.ReplaceValue(agencyID, 0, Nothing), TransactionTypeID, familyTerminationStatus, False, Utilities.ReplaceValue(programID, 0,
                 Nothing), Utilities.ReplaceValue(specialistID, 0, Nothing), void, Utilities.ReplaceValue(providerID, 0, Nothing), limitToProgram.Value, Utilities.ReplaceValue(
-                ReferenceNum, "", Nothing), Page * 10, New Integer?(FamilyFeeHistoryController.pageSize))
+                ReferenceNum, "", Nothing), (Page - 1) * FamilyFeeHistoryController.pageSize, New Integer?(FamilyFeeHistoryController.pageSize))
 
             If summaryData IsNot Nothing Then
                 TotalRecords = summaryData.Count
             End If
-            ViewData("TotalPayment") = Math.Ceiling(((From p In summaryData Select (p.Debits)).Sum) * 100) / 100
-            ViewData("TotalCharges") = Math.Ceiling(((From p In summaryData Select (p.Credits)).Sum) * 100) / 100
-            ViewData("TotalBalance") = Math.Ceiling(((From p In summaryData Select (p.Balance)).Sum).Value * 100) / 100
+            ViewData("TotalPayment") = Math.Round(((From p In summaryData Select (p.Debits)).Sum) * 100) / 100
+            ViewData("TotalCharges") = Math.Round(((From p In summaryData Select (p.Credits)).Sum) * 100) / 100
+            ViewData("TotalBalance") = Math.Round(((From p In summaryData Select (p.Balance)).Sum).Value * 100) / 100
             ViewData("DataSource") = dataSource
             Dim summaryDataList As PaginatedList(Of FamilyFeeHistorySummaryItem) = New PaginatedList(Of FamilyFeeHistorySummaryItem)(summaryData.AsQueryable, "FamilyFeeHistorySummary", Page.Value, FamilyFeeHistoryController.pageSize, 9, "FamilyFeeHistory", "ShowSummaryPage", New With {
                 .Page = -1,
@@ -350,6 +350,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     ' Create the new family fee using the repository
                     familyFeeHistoryItem = _FamilyFeeHistoryRepository.Create(familyFeeHistoryItem)
                 Catch ex As Exception
+                    ModelState.AddModelError("message", ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error adding the family fee.  Please review the errors below.")
@@ -397,6 +398,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     ' Update the family fee using the repository
                     familyFeeHistoryItem = _FamilyFeeHistoryRepository.Update(familyFeeHistoryItem)
                 Catch ex As Exception
+                    ModelState.AddModelError("message", ex.Message)
                 End Try
             Else
                 ModelState.AddModelError("message", "There was an error updating the family fee.  Please review the errors below.")
