@@ -255,6 +255,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     ' If passed, save
                     familyFeeQueueItem = _FamilyFeeQueueRepository.Create(familyFeeQueueItem)
                 Catch ex As Exception
+                    ModelState.AddModelError("message", "There was an error adding the family fee.  " & ex.Message)
 
                 End Try
 
@@ -314,6 +315,7 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
                     familyFeeQueueItem = _FamilyFeeQueueRepository.Update(familyFeeQueueItem)
 
                 Catch ex As Exception
+                    ModelState.AddModelError("message", "There was an error updating the family fee.  " & ex.Message)
 
                 End Try
 
