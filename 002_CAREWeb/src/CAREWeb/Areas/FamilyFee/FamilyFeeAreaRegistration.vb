@@ -37,7 +37,7 @@ Namespace CAREWeb.Areas.FamilyFee
             context.MapRoute(
                "FamilyFeeHistory_OptionalParams",
                "FamilyFee/History/Index/{familyID}/{invoiceID}",
-               New With {.controller = "FamilyFeeHistory", .familyID = UrlParameter.Optional, .invoiceID = UrlParameter.Optional},
+               New With {.controller = "FamilyFeeHistory", .action = "Index", .familyID = UrlParameter.Optional, .invoiceID = UrlParameter.Optional},
                constraints:=New With {.Auth = New AuthenticationRouteConstraint()}
            )
 
