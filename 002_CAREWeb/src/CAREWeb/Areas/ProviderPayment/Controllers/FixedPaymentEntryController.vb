@@ -131,6 +131,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Return Redirect("Index")
         End Function
 
+        <AcceptVerbs(HttpVerbs.Post)>
         Function Delete(fixedPaymentEntryID As Integer) As JsonResult
             Dim message As String = "The fixed payment entry was successfully deleted."
             Dim result
