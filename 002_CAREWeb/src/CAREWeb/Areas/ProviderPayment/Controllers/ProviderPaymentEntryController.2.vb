@@ -106,9 +106,10 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
 
           _PPRepository.Update(entry)
         Catch ex As Exception
-          ' Any lookup or save failure ends here, and the response then carries the ID of a new
-          ' ProviderPaymentEntry instead of the requested one.
+          ' Any lookup or save failure ends here, and the response then carries a result of 0
+          ' with a message instead of the requested ID.
           entry = New ProviderPaymentEntry
+          Return Json(New With {.result = 0, .message = "The entry could not be updated."})
         End Try
 
 
@@ -133,7 +134,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
       End If
 
 
-      ' A result of 0 means the entry was not found. When binding fails, the entry's ID is
+      ' A result of 0 with no message means the entry was not found. When binding fails, the entry's ID is
       ' returned without any update.
       Return Json(New With {.result = entry.ID})
     End Function
