@@ -102,7 +102,7 @@ Partial Public Class ProviderPaymentEntryController
         Catch ex As Exception
             ViewData("Error") = ex.Message
             ppEntry = New ProviderPaymentEntry
-            Return Json(New With {.result = 0}) '//Return 0 so the UI code will just check if the result = 0 to see if there was an error.
+            Return Json(New With {.result = 0, .message = ex.Message}) '//Return 0 so the UI code will just check if the result = 0 to see if there was an error.
 
         End Try
 
