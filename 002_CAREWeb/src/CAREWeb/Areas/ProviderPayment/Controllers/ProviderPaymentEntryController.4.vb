@@ -184,7 +184,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             ' An empty list leaves html as Nothing, which VB compares equal to "", so an empty
             ' string is returned.
             If html = "" Then Return ""
-            html &= "</optgroup>"
+            If providerList.Count > 1 Then html &= "</optgroup>"
 
             Return html
 
@@ -224,7 +224,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                     displayName = displayName + c.RateType.Name.ToString() + "|"
                 End If
                 If c.StartTime.HasValue Then
-                    displayName = displayName + String.Format("{0: t}", c.StartTime) + "-"
+                    displayName = displayName + String.Format("{0:t}", c.StartTime) + "-"
                     If c.StopTime.HasValue Then
                         displayName = displayName + String.Format("{0:t}", c.StopTime)
                     End If
