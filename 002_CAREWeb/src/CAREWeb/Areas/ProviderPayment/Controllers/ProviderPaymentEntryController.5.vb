@@ -128,7 +128,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                 ' On failure the notice carries the exception text, and the detail view is drawn
                 ' with an empty list.
                 DisplayNotice(ex.Message)
-                Return View("_Detail", New List(Of CAREData.ProviderPaymentEntry))
+                Return View("_Detail", New List(Of CAREData.ProviderPaymentEntry_Item))
             End Try
 
         End Function
