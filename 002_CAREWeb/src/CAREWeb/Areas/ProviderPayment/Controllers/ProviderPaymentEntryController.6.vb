@@ -24,7 +24,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Validator.Validations.Add(New ValidateNumeric("FullTimeRate", "You must enter a numeric value for full time rate field."))
             Validator.Validations.Add(New ValidateNumeric("PartTimeRate", "You must enter a numeric value for part time rate field."))
             Validator.Validations.Add(New ValidateDate("AttendanceDate", "A valid date is required for the attendance date."))
-            ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations)
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
             ' Repositories
             If _AttRepository Is Nothing Then _AttRepository = _CAREDataRepository.AttendanceEntryRepository
@@ -56,7 +56,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Validator.Validations.Add(New ValidateNumeric("FullTimeRate", "You must enter a numeric value for full time rate field."))
             Validator.Validations.Add(New ValidateNumeric("PartTimeRate", "You must enter a numeric value for part time rate field."))
             Validator.Validations.Add(New ValidateDate("AttendanceDate", "A valid date is required for the attendance date."))
-            ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations)
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
             ' Repositories
             If _AttRepository Is Nothing Then _AttRepository = _CAREDataRepository.AttendanceEntryRepository
@@ -138,7 +138,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Try
                 ' Generate the attendance entries
                 If entry IsNot Nothing Then
-                    UpdateModel(entry, New String() {"AttendanceDate", "ScheduleDetailID", "ProgramID", "TimeIn", "TimeOut", "Hours", "RateTypeID", "PartTimeRate", "FullTimeRate", "Pay"}, entryData.ToValueProvider)
+                    UpdateModel(entry, New String() {"AttendanceDate", "ScheduleDetailID", "ProgramID", "TimeIn", "TimeOut", "Hours", "RateTypeID", "PartTimeRate", "FullTimeRate", "Pay", "AbsenceTypeID", "ClassroomID"}, entryData.ToValueProvider)
                     entry.ScheduleDetailMatch = GetCheckboxValue(entryData("ScheduleDetailMatch"))
                     entry.AbsenceTypeID = DefaultIfEmpty(entry.AbsenceTypeID, 0)
                     _PPRepository.UpdateAttendance(entry, childID, providerID, startDate, stopdate)
@@ -157,6 +157,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                 Return View("Att_Edit", entry)
             End Try
             'If you reached this point, the atteandance entries have not been generated
+            Return HttpNotFound("The attendance entry could not be found.")
         End Function
 
         <ValidateInput(False)>
@@ -174,7 +175,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Try
                 ' Generate the attendance entries
                 If entry IsNot Nothing Then
-                    UpdateModel(entry, New String() {"AttendanceDate", "ScheduleDetailID", "ProgramID", "TimeIn", "TimeOut", "Hours", "RateTypeID", "PartTimeRate", "FullTimeRate", "Pay"}, entryData.ToValueProvider)
+                    UpdateModel(entry, New String() {"AttendanceDate", "ScheduleDetailID", "ProgramID", "TimeIn", "TimeOut", "Hours", "RateTypeID", "PartTimeRate", "FullTimeRate", "Pay", "AbsenceTypeID", "ClassroomID"}, entryData.ToValueProvider)
                     entry.ScheduleDetailMatch = GetCheckboxValue(entryData("ScheduleDetailMatch"))
                     entry.AbsenceTypeID = DefaultIfEmpty(entry.AbsenceTypeID, 0)
                     Dim nweAttendanceDetailID As Integer = _PPRepository.CreateAttendance(entry, entryData("ChildID"), entryData("ProviderID"))
@@ -186,7 +187,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                 Return Json(New With {.detailID = entryData("AttendanceDetailID")})
             Catch ex As Exception
                 ViewData("Error") = ex.Message
-                Return Json(New With {.detailID = entryData("AttendanceDetailID")})
+                Return Json(New With {.detailID = entryData("AttendanceDetailID"), .[error] = ex.Message})
             End Try
             'If you reached this point, the atteandance entries have not been generated
         End Function
