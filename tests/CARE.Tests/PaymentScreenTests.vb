@@ -52,7 +52,7 @@ Public Class PaymentScreenTests
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/CheckDuplicatePayment", entry))
         Assert.Contains("""result"":true", Site.Post(Area & "ProviderPaymentEntry/CalculatePayment_Multiple", "DivisionID", "1", "Startdate", "10/1/2026", "Stopdate", "10/31/2026",
                                                      "ChildID", c.Child, "ProviderID", c.Provider, "PaymentSource", "3", "IncludeAttendance", "1"))
-        Assert.Contains("""result"":true", Site.GetPage(Area & $"ProviderPaymentEntry/ClearAttendance?ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
+        Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/ClearAttendance", $"ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
     ''' <summary>J088: where recorded attendance stands, Pay from is filled with 3, which the page offers, and the payment is calculated from that attendance.</summary>

@@ -60,6 +60,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             Dim result As Boolean = _PPRepository.CheckAttendance(childID, providerID, startDate, stopDate)
             Return Json(New With {.exist = result}, JsonRequestBehavior.AllowGet)
         End Function
+        <AcceptVerbs(HttpVerbs.Post)>
         Public Function ClearAttendance(ByVal ChildID As Integer, ByVal ProviderID As Integer, ByVal StartDate As Date?, ByVal StopDate As Date?) As JsonResult
             Dim result As Boolean = _PPRepository.ClearAttendance(ChildID, ProviderID, StartDate, StopDate)
             Return Json(New With {.result = result}, JsonRequestBehavior.AllowGet)
@@ -74,7 +75,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
         Function WaivedDelinquentFee(ByVal childID As Integer?, ByVal providerID As Integer?, ByVal startDate As Date?, _
                                ByVal stopDate As Date?) As ActionResult
             Validator.Validations.Add(New ValidateNotEmptyListItem("PaymentTypeID", "You must select a payment type."))
-            ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             Dim childRepo As ChildRepository = _CAREDataRepository.ChildRepository(0)
             Dim childname As String = Nothing
