@@ -86,7 +86,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             'Pag 25 of BRD
             Validator.Validations.Add(New ValidateDate("CheckDate", "A valid check date is required."))
 
-            ViewData("ClientSideValidations").addrange(Validator.ClientSideValidations())
+            ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
             Dim CheckRun As Dictionary(Of Integer, String) = New Dictionary(Of Integer, String)()
             CheckRun.Add(0, "Original Check")
@@ -322,8 +322,8 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
             voucherIDList.Add(New ProviderPaymentHistory_VoucherID() With {.VoucherID = Nothing, .VoucherTotal = "0"})
             voucherIDList.AddRange(_PPRepository.VoucherNumberList(ReplaceValue(batchIDFrom, 0), ReplaceValue(batchIDTo, 0), dataSource))
 
-            ViewData("BatchNumerTo") = batchIDFrom
-            ViewData("BatchNumberFrom") = batchIDTo
+            ViewData("BatchNumerTo") = batchIDTo
+            ViewData("BatchNumberFrom") = batchIDFrom
 
             Return View("SearchVoucherNumber", voucherIDList)
 
