@@ -45,8 +45,6 @@ Namespace CAREWeb.Areas.Reports.Controllers
         End Function
         Function DisplayReport(ByVal form As FormCollection) As ActionResult
             Dim Parameters As New List(Of SqlParameter)
-            'Get the Show inactive value and pass it as Get Value
-            Response.Write(Utilities.GetCheckboxValue(form("IncludeInactive")))
             ' Empty optional filters go in two forms: division, program group and program become
             ' 0, while family, specialist and provider become DBNull. Keep each default as it is,
             ' because the stored procedure receives the two forms as different values.
