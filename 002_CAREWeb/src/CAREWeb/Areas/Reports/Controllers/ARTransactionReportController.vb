@@ -93,11 +93,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ' Only the first comma-separated value decides the output, since a field posted
                 ' more than once arrives joined by commas. Values 1 and 2 both export, differing
                 ' only in the last Preview argument.
-                If values(0) = 1 Then
+                If values(0) = "1" Then
                     ' Preview as Excel
                     Return Preview(True, CInt(values(0)), True)
-                ElseIf values(0) = 2 Then
+                ElseIf values(0) = "2" Then
                     Return Preview(True, CInt(values(0)), False)
+                Else
+                    Return Preview(False, 0, False)
                 End If
             Else
                 ' Call Preview function to generate report and send to Report Viewer for previewing.
