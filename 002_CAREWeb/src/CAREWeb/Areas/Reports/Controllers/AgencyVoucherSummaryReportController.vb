@@ -146,17 +146,21 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             'Build rows
             Dim rows As List(Of String) = New List(Of String)
-            ' Rows are written without a header line and without quoting. Values appear in the
-            ' result set's column order.
+            ' Rows are written without a header line. A value holding a comma, quote or line break
+            ' is quoted. Values appear in the result set's column order.
             For Each dataRow As DataRow In dataSet.Tables(0).Rows
                 Dim row As String = ""
+                Dim started As Boolean = False
                 For Each dataColumn As DataColumn In dataSet.Tables(0).Columns
-                    If row <> "" Then row &= ","
+                    If started Then row &= ","
                     ' A column whose name contains "RowID" (case-sensitive) adds no value. A
-                    ' separator is still added once the row has text, so columns Name, RowID,
-                    ' Amount give "Smith,,12.50", while a leading RowID column leaves no empty
-                    ' field.
-                    If Not dataColumn.ColumnName.Contains("RowID") Then row &= dataRow(dataColumn.ColumnName).ToString
+                    ' separator is still added once a value has been written (even an empty one),
+                    ' so columns Name, RowID, Amount give "Smith,,12.50", while a leading RowID
+                    ' column leaves no empty field.
+                    If Not dataColumn.ColumnName.Contains("RowID") Then
+                        row &= CsvField(dataRow(dataColumn.ColumnName).ToString)
+                        started = True
+                    End If
                 Next
                 rows.Add(row)
             Next
@@ -187,6 +191,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim fileStream As Byte() = System.Text.Encoding.UTF8.GetBytes(fileContents)
             Return File(fileStream, contentType, fileName)
 
+        End Function
+
+        Private Function CsvField(value As String) As String
+            If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
+            Return """" & value.Replace("""", """""") & """"
         End Function
     End Class
 End Namespace
