@@ -966,6 +966,7 @@ default1:
                     Else
                         Report = New AttendanceSheetReport_Default
                         AdditionalParameters = AdditionalParams.ToArray
+                        params.Add(New SqlClient.SqlParameter("@criProgramGroupID", DefaultIfEmpty(FixDataType(form("ProgramGroupID"), SqlDbType.Int), 0)))
                         Parameters = params.ToArray()
                     End If
 
