@@ -149,7 +149,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 				End If
 
 
-				If Header IsNot Nothing Then
+				If divisionRecord IsNot Nothing Then
 					ViewData("DivisionName") = divisionRecord.Name
 
 					ViewData("DivisionID") = divisionRecord.ID
@@ -162,6 +162,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
 			Catch ex As Exception
 				'5/11/2022 - Add support for new header
+				ViewData("ErrorSummary") = ex.Message
 				ViewData("DivisionName") = "All"
 				ViewData("DivisionID") = id
 
