@@ -194,9 +194,10 @@ Public Class CD9400ReportController
             End If
             Return View("Header", cdRep)
 
-        Catch
-            ' Any failure shows the header page with a blank record rather than an error view.
-            Return View("Header", New CAREData.CD9400ReportHeader)
+        Catch ex As Exception
+            ' Any failure shows the error view rather than the header page.
+            DisplayNotice(ex.Message)
+            Return View("Error")
 
         End Try
 
