@@ -139,9 +139,8 @@ Public Class CD9608BReportController
     End If
 
     Dim listOfParams As New List(Of SqlClient.SqlParameter)
-    ' The vendor number is a fixed literal here, so edits to the header's VendorNumber are not
-    ' used in the detail report.
-    listOfParams.Add(New SqlClient.SqlParameter("_VendorNumber", "4555"))
+    ' The vendor number comes from the division's saved header, as in DisplayReport.
+    listOfParams.Add(New SqlClient.SqlParameter("_VendorNumber", headerInfo.VendorNumber))
     listOfParams.Add(New SqlClient.SqlParameter("_AgencyContact", headerInfo.AgencyContact))
     listOfParams.Add(New SqlClient.SqlParameter("_AgencyName", headerInfo.AgencyName))
     listOfParams.Add(New SqlClient.SqlParameter("_TelephoneNumber", headerInfo.TelephoneNumber))
@@ -211,7 +210,8 @@ Public Class CD9608BReportController
 
       Return View("Header", headerRecord)
     Catch ex As Exception
-      ' Any lookup error shows an empty header with no error message.
+      ' Any lookup error shows an empty header with the error message.
+      ViewData("ErrorSummary") = ex.Message
       Return View("Header", New CAREData.CD9608BReportHeader)
     End Try
 
