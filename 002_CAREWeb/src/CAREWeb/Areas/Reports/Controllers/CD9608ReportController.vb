@@ -78,13 +78,13 @@ Public Class CD9608ReportController
     criteria(2) = New SqlClient.SqlParameter("@criStartDate", DefaultIfEmpty(FixDataType(form("StartDate"), SqlDbType.DateTime), DBNull.Value))
     criteria(3) = New SqlClient.SqlParameter("@criStopDate", DefaultIfEmpty(FixDataType(form("StopDate"), SqlDbType.DateTime), DBNull.Value))
     criteria(4) = New SqlClient.SqlParameter("@criExceptionalNeeds", DefaultIfEmpty(FixDataType(form("ExceptionalNeeds"), SqlDbType.Int), 2))
-    ' An empty ReportFormat sends 2 to the procedure, but the Select below defaults to 1.
+    ' An empty ReportFormat sends 2 to the procedure, and the Select below defaults to 2 as well.
     criteria(5) = New SqlClient.SqlParameter("@criReportFormat", DefaultIfEmpty(FixDataType(form("ReportFormat"), SqlDbType.Int), 2))
     criteria(6) = New SqlClient.SqlParameter("@criLanguage", DefaultIfEmpty(FixDataType(form("Language"), SqlDbType.Int), 0))
     criteria(7) = New SqlClient.SqlParameter("@criCopies", DefaultIfEmpty(FixDataType(form("NumberOfCopies"), SqlDbType.Int), 1))
 
-    ' Only formats 2, 3 and 4 set Report and FileName, and the default of 1 matches no case.
-    Select Case DefaultIfEmpty(FixDataType(form("ReportFormat"), SqlDbType.Int), 1)
+    ' Only formats 2, 3 and 4 set Report and FileName; an empty format defaults to 2.
+    Select Case DefaultIfEmpty(FixDataType(form("ReportFormat"), SqlDbType.Int), 2)
       Case 2, 3
 
         Report = New CD9608Report
