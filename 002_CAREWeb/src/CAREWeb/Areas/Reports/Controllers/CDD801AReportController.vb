@@ -156,9 +156,10 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
                 ' Send the record over to the view.
                 Return View("Header", HeaderRecord)
-            Catch
-                ' Send an empty record to the view.
-                Return View("Header", New CDD801AReportHeader)
+            Catch excpError As Exception
+                ' Show the error instead of an empty record.
+                DisplayNotice(excpError.Message)
+                Return View("Error")
             End Try
         End Function
 
