@@ -258,7 +258,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 If IsNothing(pageModel) Then pageModel = HeaderRepository.[New](id)
 
                 Return View("Header", pageModel)
-            Catch
+            Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New CW115ReportHeader)
             End Try
         End Function
