@@ -75,7 +75,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' Converts the stage id into the label shown on the report. Ids outside 1–5, including
             ' a missing field, leave the label empty.
-            Select Case Convert.ToByte(form("CalWORKsStageID"))
+            Select Case If(String.IsNullOrEmpty(form("CalWORKsStageID")), CByte(0), Convert.ToByte(form("CalWORKsStageID")))
                 Case 1
                     calWORKsStage = "Stage 1"
                 Case 2
