@@ -152,10 +152,12 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' Values 1 and 2 both call Preview with True as the first argument and the first value
             ' as the second. They differ only in the third argument, True for 1 and False for 2.
-            If exportFormat(0) = 1 Then
+            If exportFormat(0) = "1" Then
                Return Preview(True, exportFormat(0), True)
-            ElseIf exportFormat(0) = 2 Then
+            ElseIf exportFormat(0) = "2" Then
                Return Preview(True, exportFormat(0), False)
+            Else
+               Return Preview()
             End If
          Else
             Return Preview()
