@@ -89,10 +89,14 @@ Inherits ReportController
         For Each _row As DataRow In _orig.Tables(0).Rows
             Dim _cols As String = ""
             For Each _col As DataColumn In _orig.Tables(0).Columns
-                If _cols <> "" Then
+                If _col.Ordinal > 0 Then
                     _cols += ","
                 End If
-                _cols += _row(_col.ColumnName).ToString.ToUpper
+                Dim _val As String = _row(_col.ColumnName).ToString.ToUpper
+                If _val.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+                    _val = """" & _val.Replace("""", """""") & """"
+                End If
+                _cols += _val
             Next
             _rows.Add(_cols)
         Next
