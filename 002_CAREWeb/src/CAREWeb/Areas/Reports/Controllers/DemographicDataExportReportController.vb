@@ -87,14 +87,16 @@ Namespace CAREWeb.Areas.Reports.Controllers
             FileLines = New List(Of String)
             For Each row As DataRow In dataRet.Tables(0).Rows
                 Dim rowString As String = ""
+                Dim started As Boolean = False
                 For Each column As DataColumn In dataRet.Tables(0).Columns
-                    If rowString <> "" Then
+                    If started Then
                         rowString &= ","
                     End If
                     ' A column whose name contains "RowID" anywhere has its value left out.
                     If Not column.ColumnName.Contains("RowID") Then
-                        ' Values are written through ToString with no quoting or escaping.
-                        rowString &= row(column.ColumnName).ToString
+                        ' Values are written through ToString, quoted when they hold a comma, quote or line break.
+                        rowString &= QuoteField(row(column.ColumnName).ToString)
+                        started = True
                     End If
                 Next
                 FileLines.Add(rowString)
@@ -131,6 +133,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Return File(System.Text.Encoding.UTF8.GetBytes(strFile), contenttype, downloadname)
 
 
+        End Function
+
+        Private Function QuoteField(value As String) As String
+            If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+                Return """" & value.Replace("""", """""") & """"
+            End If
+            Return value
         End Function
 
     End Class
