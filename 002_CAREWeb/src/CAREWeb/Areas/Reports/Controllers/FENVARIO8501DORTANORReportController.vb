@@ -266,8 +266,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 End If
 
                 Return View("Header", headerRecord)
-            Catch
-                ' Any failure while loading shows an empty header form rather than an error page.
+            Catch ex As Exception
+                ' Any failure while loading shows an empty header form with the error message rather than an error page.
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New FENVARIO8501DORTANORReportHeader)
             End Try
 
@@ -376,8 +377,14 @@ Namespace CAREWeb.Areas.Reports.Controllers
             If Not IsNothing(formData("SectionIVIndirectCostsPercentage")) And formData("SectionIVIndirectCostsPercentage") <> "" Then
                 ' A percentage typed as "12.5%" or "12.5" is stored as the fraction 0.125. The
                 ' form value is rewritten here, before TryUpdateModel binds it, so the record
-                ' never receives the raw percent figure.
-                formData("SectionIVIndirectCostsPercentage") = Convert.ToDecimal(formData("SectionIVIndirectCostsPercentage").Replace("%", "")) / 100
+                ' never receives the raw percent figure. A non-numeric value is left as posted, so
+                ' binding below fails, and the message says why.
+                Dim indirectPercent As Decimal
+                If Decimal.TryParse(formData("SectionIVIndirectCostsPercentage").Replace("%", ""), indirectPercent) Then
+                    formData("SectionIVIndirectCostsPercentage") = indirectPercent / 100
+                Else
+                    ViewData("ErrorSummary") = "A valid indirect costs percentage is required."
+                End If
             End If
             Dim accountingEntryRecord As FENVARIO8501DORTANORReportAccountingEntry
 
@@ -395,10 +402,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 ViewData("ErrorSummary") = ee.Message
                 Return View("AccountingEntry", New FENVARIO8501DORTANORReportAccountingEntry)
             End Try
-            ' No field list is given, so every posted field with a matching property is bound. A
+            ' Every posted field with a matching property is bound except the record keys. A
             ' new record gets its FiscalYear and ProgramGroupID from the posted values here,
             ' because New(id) is given only the division.
-            If TryUpdateModel(accountingEntryRecord, formData.ToValueProvider) Then
+            Dim excludedKeys As String() = If(createNew, New String() {"DivisionID"}, New String() {"DivisionID", "ProgramGroupID", "FiscalYear"})
+            If TryUpdateModel(accountingEntryRecord, Nothing, Nothing, excludedKeys, formData.ToValueProvider) Then
 
                 Try
                     If createNew Then
