@@ -213,7 +213,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 End If
                 ViewData("ProgramGroupID") = programgroupID
                 Return View("Header", header)
-            Catch
+            Catch ex As ModelValidation.ModelValidationException
+                ProcessValidationErrors(ex, HeaderRepository)
+                ViewData("ProgramGroupID") = programgroupID
+                Return View("Header", New FENVARIO8501ReportHeader)
+            Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
+                ViewData("ProgramGroupID") = programgroupID
                 Return View("Header", New FENVARIO8501ReportHeader)
             End Try
         End Function
@@ -296,8 +302,14 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim isNew = False
 
             'Percent values
+            Dim indirectPercent As Decimal
             If Not formData("SectionIVIndirectCostsPercentage") Is Nothing And formData("SectionIVIndirectCostsPercentage") <> "" Then
-                formData("SectionIVIndirectCostsPercentage") = CDec(formData("SectionIVIndirectCostsPercentage").Replace("%", "")) / 100
+                ' A non-numeric value is left as posted, so binding below fails, and the message says why.
+                If Decimal.TryParse(formData("SectionIVIndirectCostsPercentage").Replace("%", ""), indirectPercent) Then
+                    formData("SectionIVIndirectCostsPercentage") = indirectPercent / 100
+                Else
+                    ViewData("ErrorSummary") = "A valid indirect costs percentage is required."
+                End If
             End If
 
             Dim accounting As FENVARIO8501ReportAccountingEntry
