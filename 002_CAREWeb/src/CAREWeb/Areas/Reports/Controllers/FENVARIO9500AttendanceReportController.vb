@@ -264,8 +264,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 End If
                 ' Display the header form
                 Return View("Header", result)
-            Catch
-                ' if there was an error then create a dummy report and display the record
+            Catch ex As Exception
+                ' if there was an error then create a dummy report and display the record with the error message
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New FENVARIO9500AttendanceReportHeader)
             End Try
         End Function
@@ -390,10 +391,16 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim result As FENVARIO9500ReportAccountingEntry
             Dim NewEntry As Boolean = False
 
+            Dim indirectPercent As Decimal
             If (formData("SectionIVIndirectCostsPercentage") IsNot Nothing And formData("SectionIVIndirectCostsPercentage") <> "") Then
                 ' The value is entered as a percent and stored as a fraction: "12.5%" has the sign
-                ' stripped and is divided by 100, giving 0.125. An empty field is left as posted.
-                formData("SectionIVIndirectCostsPercentage") = CStr(CDec(formData("SectionIVIndirectCostsPercentage").Replace("%", "")) / 100)
+                ' stripped and is divided by 100, giving 0.125. An empty field is left as posted; a
+                ' non-numeric one too, so binding below fails, and the message says why.
+                If Decimal.TryParse(formData("SectionIVIndirectCostsPercentage").Replace("%", ""), indirectPercent) Then
+                    formData("SectionIVIndirectCostsPercentage") = CStr(indirectPercent / 100)
+                Else
+                    ViewData("ErrorSummary") = "A valid indirect costs percentage is required."
+                End If
             End If
 
             Try
