@@ -209,7 +209,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
 					record = HeaderRepository.[New](id, programgroupID)
 				End If
 				Return View("Header", record)
-			Catch
+			Catch ex As Exception
+				ViewData("ErrorSummary") = ex.Message
 				Return View("Header", New FENVARIO9500DORTANORReportHeader)
 			End Try
 		End Function
@@ -291,7 +292,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
 			Dim newRecord As Boolean = False
 
 			If formData("SectionIVIndirectCostsPercentage") IsNot Nothing And formData("SectionIVIndirectCostsPercentage") <> "" Then
-				formData("SectionIVIndirectCostsPercentage") = CStr(CDec(formData("SectionIVIndirectCostsPercentage").Replace("%", "")) / 100)
+				Try
+					formData("SectionIVIndirectCostsPercentage") = CStr(CDec(formData("SectionIVIndirectCostsPercentage").Replace("%", "")) / 100)
+				Catch ex As InvalidCastException
+					ViewData("ErrorSummary") = "A valid indirect costs percentage is required."
+				Catch ex As OverflowException
+					ViewData("ErrorSummary") = "A valid indirect costs percentage is required."
+				End Try
 			End If
 
 			Try
