@@ -45,6 +45,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 CAREDataRepository.CheckSecurityRightsReport()
             Catch ex As ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, CAREDataRepository)
+                Return New HttpStatusCodeResult(403, "Forbidden")
             End Try
 
             'Add in the start and stop time
@@ -133,7 +134,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 End If
 
                 Return View("Header", header)
+            Catch ex As ModelValidation.ModelValidationException
+                ProcessValidationErrors(ex, HeaderRepository)
+                Return View("Header", New FENVARIO9516DReportHeader())
             Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New FENVARIO9516DReportHeader())
             End Try
 
