@@ -55,8 +55,8 @@ Public Class FamilyFeeRegisterReportController
 
         Dim AdditionalParameters As New List(Of System.Data.SqlClient.SqlParameter)
 
-        ' A missing field converts to 0 and shows "All". Text that is not a number throws here.
-        Dim DivisionID As Integer = Convert.ToInt32(form("DivisionID"))
+        ' A missing or empty field converts to 0 and shows "All". Text that is not a number throws here.
+        Dim DivisionID As Integer = Convert.ToInt32(If(String.IsNullOrEmpty(form("DivisionID")), "0", form("DivisionID")))
         Dim selectedDivision As CAREData.Division
         Dim DivisionName As String
 
