@@ -1973,7 +1973,7 @@ BEGIN
         'srptFamilyNOA_TALREVAN_ST113', 'srptFamilyNOA_TALREVAN_ST112', 'srptFamilyNOA_TALREVAN_ST111', 'srptFamilyNOA_TALREVAN_ST114',
         'srptFamilyNOA_ELRATIA_ST116_Spanish', 'srptFamilyNOA_ELRATIA_ST116', 'srptFamilyNOA_ELRATIA_ST109', 'srptFamilyNOA_ELRATIA_ST115',
         'srptFamilyNOA_ELRATIA_ST110', 'srptFamilyNOA_ELRATIA_ST113', 'srptFamilyNOA_ELRATIA_ST112', 'srptFamilyNOA_ELRATIA_ST111', 'srptFamilyNOA_ELRATIA_ST114',
-        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_RivDALLAFEN', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
+        'srptFamilyNOA_SydeRex', 'srptFamilyNOA_RivDALLAFEN', 'srptFamilyNOA_ST116_Spanish', 'srptFamilyNOA_ST116', 'srptFamilyNOA_ST109', 'srptFamilyNOA_ST114', 'srptFamilyNOA_ST115', 'srptFamilyNOA_ST110',
         'srptFamilyNOA_DALLAFEN_Default_ST113', 'srptFamilyNOA_ST112', 'srptFamilyNOA_DALLAFEN_Default_ST111', 'srptFamilyNOA_VALSATRO_ST112',
         'srptFamilyNOA_ELRATIA_ST106', 'srptFamilyNOA_VALSATRO_ST106', 'srptFamilyNOA_TALREVAN_ST106',
         'srptFamilyNOA_ZALDEMEX_Default', 'srptFamilyNOA_DefaultOriginal'] LOOP

@@ -297,6 +297,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             bfd = FamilyNOARepository.Find(form("NOAID"))
             NOAID = form("NOAID")
          ElseIf form("FamilyNOAID") IsNot Nothing Then
+            bfd = FamilyNOARepository.Find(form("FamilyNOAID"))
             NOAID = form("FamilyNOAID")
          End If
 
@@ -334,8 +335,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
          Dim subReportParameters As New List(Of SqlParameter)
 
          ' From here on, bfd must have been found. It is dereferenced without a check here and in
-         ' the layout selection below. Only the ID and NOAID paths load it; the FamilyNOAID path
-         ' sets NOAID alone.
+         ' the layout selection below. The ID, NOAID and FamilyNOAID paths each load it.
          subReportParameters.Add(New SqlParameter("_FamilyFeeSchedule", CareDataRepository.FamilyIncomeFeeHistoryRepository(0).GetFamilyFeeSchedule(bfd.FamilyID, bfd.EffectiveDate)))
          subReportParameters.Add(New SqlClient.SqlParameter("_ShowFamilyFeeProjection", enableNOAFamilyFeeProjection))
          subReportParameters.Add(New SqlClient.SqlParameter("_ShowFamilyFeeProjection_ZALDEMEX", enableNOAFamilyFeeProjection_ZALDEMEX))
@@ -693,7 +693,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' document borrows the TALREVAN Armenian layout and procedure, because this
                      ' format has no Armenian layout of its own.
                      If bfd.Change Then
-                        Me.StoredProcedureName = "srptFamilyNOA_ST115"
+                        Me.StoredProcedureName = "srptFamilyNOA_ST114"
 
                         If spanish Then
                            Report = New FamilyNOAReport_DALLAFEN_DefaultSpanish_ST114
