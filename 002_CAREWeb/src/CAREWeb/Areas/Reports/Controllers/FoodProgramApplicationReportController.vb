@@ -160,6 +160,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
                 Return View("Header", lclHeaderRecord)
             Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New FoodProgramApplicationReportHeader)
             End Try
 
