@@ -46,7 +46,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
         ''' </summary>
         Function DisplayReport(form As FormCollection) As ActionResult
             'Create array of stored procedure parameters
-            Dim Parameters As SqlClient.SqlParameter() = New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@criIncomeFeeID", DefaultIfEmpty(FixDataType(form("IncomeFeeID"), SqlDbType.Date), DBNull.Value))}
+            Dim Parameters As SqlClient.SqlParameter() = New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@criIncomeFeeID", DefaultIfEmpty(FixDataType(form("IncomeFeeID"), SqlDbType.Int), DBNull.Value))}
 
             'Create instance of correct report class
             Report = New IncomeCalculationSheetReport()
@@ -78,7 +78,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim feeScheduleID As Integer = CareDataRepository.FamilyIncomeFeeHistoryRepository(0).FamilyFeeScheduleDescription(incomeFeeHist.FamilyID, incomeFeeHist.FamilyFeeEffectiveDate)
 
             'Create array of stored procedure parameters
-            Dim Parameters As SqlClient.SqlParameter() = New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@criIncomeFeeID", DefaultIfEmpty(FixDataType(incomeFeeID, SqlDbType.Date), DBNull.Value)), New SqlClient.SqlParameter("@criFamilyFeeSchedule", DefaultIfEmpty(FixDataType(feeScheduleID, SqlDbType.Date), DBNull.Value))}
+            Dim Parameters As SqlClient.SqlParameter() = New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@criIncomeFeeID", DefaultIfEmpty(FixDataType(incomeFeeID, SqlDbType.Int), DBNull.Value)), New SqlClient.SqlParameter("@criFamilyFeeSchedule", DefaultIfEmpty(FixDataType(feeScheduleID, SqlDbType.Int), DBNull.Value))}
 
             'Create instance of correct report class
             Report = New IncomeCalculationSheetReport()
