@@ -255,7 +255,7 @@ Public Class MELRATIA9600ReportController
 			Return reportObject
 
 		Catch ex As Exception
-
+			Throw
 		End Try
 
 
@@ -370,6 +370,7 @@ Public Class MELRATIA9600ReportController
 			End If
 
 		Catch ex As Exception
+			ProcessSystemError(ex)
 		End Try
 
 	End Sub
