@@ -112,7 +112,7 @@ Public Class PersonalRightsReportController
 
     ''' <summary>
     ''' id is the division key passed to Find. A missing header is shown from HeaderRepository.New,
-    ''' and nothing here calls Create. Any exception shows an empty header form with no message.
+    ''' and nothing here calls Create. Any exception shows the error view with its message.
     ''' </summary>
     Function ModifyHeader(id As Integer) As ActionResult
         Try
@@ -123,8 +123,9 @@ Public Class PersonalRightsReportController
             End If
 
             Return View("Header", header)
-        Catch
-            Return View("Header", New PersonalRightsReportHeader)
+        Catch ex As Exception
+            Me.DisplayNotice(ex.Message)
+            Return View("Error")
         End Try
     End Function
 
