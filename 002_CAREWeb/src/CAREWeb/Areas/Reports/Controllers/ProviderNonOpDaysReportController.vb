@@ -38,6 +38,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 CAREDataRepository.CheckSecurityRights()
             Catch ex As ModelValidation.ModelValidationException
                 ProcessValidationErrors(ex, CAREDataRepository)
+                DisplayNotice(ex.Message)
+                Return View("Error")
             End Try
 
             ViewData("ProviderID") = ProviderId
