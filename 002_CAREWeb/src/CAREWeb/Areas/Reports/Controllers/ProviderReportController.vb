@@ -29,7 +29,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Validator.Validations.Add(New ValidateDate("EffectiveDateTo", "You must enter a valid effective stop date."))
             Validator.Validations.Add(New ValidateDateRange("EffectiveDateFrom", "EffectiveDateTo", "The Effective stop date must be on or after the Effective start date."))
             Validator.Validations.Add(New ValidateInteger("ProviderID", "A valid provider ID is required."))
-            Validator.Validations.Add(New ValidateTextRange("ProviderNameFrom", "ProviderNameTo", "The ending provider name filter must be on or after the beginning provider name filter."))
+            Validator.Validations.Add(New ValidateTextRange("ProviderNameStart", "ProviderNameStop", "The ending provider name filter must be on or after the beginning provider name filter."))
             Validator.Validations.Add(New ValidateTextRange("ZipCodeStart", "ZipCodeStop", "The ending zip code must be after the beginning zip code."))
             Validator.Validations.Add(New ValidateNotEmptyListItem("DivisionID", "You must select a division."))
             Validator.Validations.Add(New ValidateNotEmptyListItem("ProgramID", "You must select a program."))
