@@ -33,7 +33,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim rfd As ProviderRequestForDocumentation
             Dim showLetter As Boolean = False
             rfd = CAREDataRepository.Entities.ProviderRequestsForDocumentation.Where(Function(e) e.ID = rfdID).FirstOrDefault
-            If rfd.TemplateID.HasValue Then
+            If rfd IsNot Nothing AndAlso rfd.TemplateID.HasValue Then
                 Dim templateData = CAREDataRepository.Entities.ProviderNOATemplates.Where(Function(e) e.ID = rfd.TemplateID).FirstOrDefault
                 If templateData IsNot Nothing Then
                     showLetter = templateData.Letter
