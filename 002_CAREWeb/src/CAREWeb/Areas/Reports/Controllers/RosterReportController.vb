@@ -145,6 +145,8 @@ Public Class RosterReportController
                 Return Preview(True, CInt(isExcelExport(0)))
             ElseIf isExcelExport(0) = 2 Then
                 Return Preview(True, CInt(isExcelExport(0)), False)
+            Else
+                Return Preview()
             End If
         Else
             Return Preview()
