@@ -50,11 +50,13 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             'this is the page where you are going to ask for the crteria date
             Try
-                ' A failed rights check is processed here but, unlike Index, still falls through
-                ' to the Criteria view.
+                ' As in Index, a failed rights check is processed here and the error view is
+                ' returned instead of the Criteria view.
                 CAREDataRepository.CheckSecurityRights()
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, CAREDataRepository)
+                DisplayNotice(ex.Message)
+                Return View("Error")
             End Try
 
 
