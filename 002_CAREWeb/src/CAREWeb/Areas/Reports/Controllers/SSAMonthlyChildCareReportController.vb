@@ -51,7 +51,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' Each date pair below gets one date check per end and one range check naming both
             ' fields, From first and To second.
             Validator.Validations.Add(New ValidateDate("SSAMonthlyChildCareStatusTo", "A valid SSAMonthlyChildCare status stop date is required."))
-            Validator.Validations.Add(New ValidateDateRange("SSAMonthlyChildCareStatusEntryDateFrom", "SSAMonthlyChildCareStatusEntryDateTo", "The SSAMonthlyChildCare status stop date cannot occur earlier than the SSAMonthlyChildCare status start date."))
+            Validator.Validations.Add(New ValidateDateRange("SSAMonthlyChildCareStatusFrom", "SSAMonthlyChildCareStatusTo", "The SSAMonthlyChildCare status stop date cannot occur earlier than the SSAMonthlyChildCare status start date."))
             Validator.Validations.Add(New ValidateDate("CurrentFeeEffectiveDateFrom", "A valid beginning SSAMonthlyChildCare fee effective date is required."))
             Validator.Validations.Add(New ValidateDate("CurrentFeeEffectiveDateTo", "A valid ending SSAMonthlyChildCare fee effective date is required."))
             Validator.Validations.Add(New ValidateDateRange("CurrentFeeEffectiveDateFrom", "CurrentFeeEffectiveDateTo", "The ending SSAMonthlyChildCare fee effective date cannot occur earlier than the beginning SSAMonthlyChildCare fee effective date."))
@@ -104,12 +104,12 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Validator.Validations.Add(New ValidateTextRange("ZipCodeFrom", "ZipCodeTo", "The ending zip code must be after the beginning zip code."))
             ' Child leave-of-absence start and stop ranges follow the same pattern as the family
             ' date pairs.
-            Validator.Validations.Add(New ValidateDate("LOAStartFrom", "A valid beginning child LOA start date is required."))
-            Validator.Validations.Add(New ValidateDate("LOAStartTo", "A valid ending child LOA start date is required."))
-            Validator.Validations.Add(New ValidateDateRange("LOAStartFrom", "LOAStartTo", "The ending child LOA start date must be on or after the beginning child LOA start date."))
-            Validator.Validations.Add(New ValidateDate("LOAStopFrom", "A valid beginning child LOA stop date is required."))
-            Validator.Validations.Add(New ValidateDate("LOAStopTo", "A valid ending child LOA stop date is required."))
-            Validator.Validations.Add(New ValidateDateRange("LOAStopFrom", "LOAStopTo", "The ending child LOA stop date must be on or after the beginning child LOA stop date."))
+            Validator.Validations.Add(New ValidateDate("ChildLOAStartFrom", "A valid beginning child LOA start date is required."))
+            Validator.Validations.Add(New ValidateDate("ChildLOAStartTo", "A valid ending child LOA start date is required."))
+            Validator.Validations.Add(New ValidateDateRange("ChildLOAStartFrom", "ChildLOAStartTo", "The ending child LOA start date must be on or after the beginning child LOA start date."))
+            Validator.Validations.Add(New ValidateDate("ChildLOAStopFrom", "A valid beginning child LOA stop date is required."))
+            Validator.Validations.Add(New ValidateDate("ChildLOAStopTo", "A valid ending child LOA stop date is required."))
+            Validator.Validations.Add(New ValidateDateRange("ChildLOAStopFrom", "ChildLOAStopTo", "The ending child LOA stop date must be on or after the beginning child LOA stop date."))
 
             '----------------------------------------------------------------------------------------------
             ' check for a valid date
@@ -118,7 +118,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             ' Child status, termination and schedule effective dates follow the same from/to
             ' pattern as the family dates.
             Validator.Validations.Add(New ValidateDate("ChildStatusTo", "A valid child status stop date is required."))
-            Validator.Validations.Add(New ValidateDateRange("ChildStatusDateFrom", "ChildStatusDateTo", "The child status stop date must be on or after child status start date."))
+            Validator.Validations.Add(New ValidateDateRange("ChildStatusFrom", "ChildStatusTo", "The child status stop date must be on or after child status start date."))
             Validator.Validations.Add(New ValidateDate("ChildTermFrom", "A valid child termination start date is required."))
             Validator.Validations.Add(New ValidateDate("ChildTermTo", "A valid child termination stop date is required."))
             Validator.Validations.Add(New ValidateDateRange("ChildTermFrom", "ChildTermTo", "The ending child termination date must be on or after the beginning child termination date."))
