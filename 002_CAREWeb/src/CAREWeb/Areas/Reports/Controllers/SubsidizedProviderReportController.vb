@@ -130,7 +130,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             For Each r As DataRow In ds.Tables(0).Rows
                 Dim line = ""
                 For Each col As DataColumn In ds.Tables(0).Columns
-                    If Not line = "" Then
+                    If Not col.Ordinal = 0 Then
                         line = line + vbTab
                     End If
                     line = line + r(col.ColumnName).ToString.ToUpper()
@@ -159,7 +159,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             If Not form("VoucherDateFrom") = "" Then
                 Dim txtMonth = CDate(form("VoucherDateFrom")).Month
                 Dim txtYear = CDate(form("VoucherDateFrom")).Year
-                exportFileName = GetFileName(CInt(form("DivisionID")), txtMonth, txtYear)
+                exportFileName = GetFileName(If(form("DivisionID") = "", 0, CInt(form("DivisionID"))), txtMonth, txtYear)
             End If
 
             Return File(byteArr, "text/plain", If(exportFileName = "", "SubsidizedProviderReport.txt", exportFileName))
@@ -191,6 +191,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 Return View("Header", headerRecord)
 
             Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New SubsidizedProviderReportHeader())
             End Try
         End Function
