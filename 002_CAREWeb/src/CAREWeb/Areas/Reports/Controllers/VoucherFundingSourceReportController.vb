@@ -22,8 +22,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
       Validator.Validations.Add(New ValidateDate("ExportStop", "A valid ending export date is required."))
       Validator.Validations.Add(New ValidateDate("ServiceStart", "A valid beginning service date is required."))
       Validator.Validations.Add(New ValidateDate("ServiceStop", "A valid ending service date is required."))
-      Validator.Validations.Add(New ValidateDate("VoucherFrom", "A valid beginning voucher date is required."))
-      Validator.Validations.Add(New ValidateDate("VoucherTo", "A valid ending voucher date is required."))
+      Validator.Validations.Add(New ValidateInteger("VoucherFrom", "A valid beginning voucher number is required."))
+      Validator.Validations.Add(New ValidateInteger("VoucherTo", "A valid ending voucher number is required."))
       ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
     End Sub
