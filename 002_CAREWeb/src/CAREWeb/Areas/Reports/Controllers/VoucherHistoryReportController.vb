@@ -140,8 +140,10 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' Only formats 1 through 6 pick a layout, and each layout is paired with its own
             ' stored procedure, so a new grouping needs both assignments. This reads the raw
-            ' field, while @criGrouping above falls back to 1 when the field is empty.
-            Select Case Convert.ToByte(form("ReportFormat"))
+            ' field, falling back to 1 when it is empty as @criGrouping above does.
+            Dim reportFormat As Integer = 1
+            If Not String.IsNullOrEmpty(form("ReportFormat")) Then Integer.TryParse(form("ReportFormat"), reportFormat)
+            Select Case reportFormat
                 Case 1
                     Report = New VoucherHistoryReport_Provider()
                     StoredProcedureName = "srptVoucherHistoryByProvider"
@@ -160,6 +162,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 Case 6
                     Report = New VoucherHistoryReport_ControlNumber()
                     StoredProcedureName = "srptVoucherHistoryByControlNumber"
+                Case Else
+                    DisplayNotice("You must select a valid report format.")
+                    Return View("Error")
             End Select
 
             CriteriaData = form
