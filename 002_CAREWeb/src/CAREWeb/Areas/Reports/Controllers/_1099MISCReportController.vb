@@ -164,7 +164,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 For Each column As DataColumn In ds.Tables.Item(0).Columns
                     If column.Ordinal > 0 Then line2 += ","
                     ' Every value is upper-cased. A DBNull value becomes an empty string.
-                    line2 += row.Item(column.ColumnName).ToString.ToUpper
+                    Dim value As String = row.Item(column.ColumnName).ToString.ToUpper
+                    If value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then value = """" & value.Replace("""", """""") & """"
+                    line2 += value
                 Next
                 lines.Add(line2)
             Next
