@@ -226,6 +226,7 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             Else
                 ModelState.AddModelError("User", "Logon is already in use.  Please use a different logon.")
+                Return Content(False)
             End If
 
             Try
@@ -245,6 +246,13 @@ Namespace CAREWeb.Areas.Security.Controllers
                 ModelState.AddModelError("Add User", ErrorStatus)
             Catch ex As MembershipPasswordException
             End Try
+
+            If Not ModelState.IsValid Then
+                ' Remove the user record so it stays in step with security
+                CAREDataRepository.Entities.DeleteObject(CAREDataRepository.Entities.Users.First(Function(u) u.Logon = Logon))
+                CAREDataRepository.Entities.SaveChanges()
+                Return Content(False)
+            End If
 
             Return Content(True)
         End Function
@@ -267,9 +275,11 @@ Namespace CAREWeb.Areas.Security.Controllers
             Next
             CAREDataRepository.Entities.SaveChanges()
 
-            For Each i As Integer In AllowedUserDivisions
-                CAREDataRepository.Entities.UserDivisions.AddObject(New UserDivision With {.UserID = userID, .DivisionID = i})
-            Next
+            If AllowedUserDivisions IsNot Nothing Then
+                For Each i As Integer In AllowedUserDivisions
+                    CAREDataRepository.Entities.UserDivisions.AddObject(New UserDivision With {.UserID = userID, .DivisionID = i})
+                Next
+            End If
             CAREDataRepository.Entities.SaveChanges()
 
             Return Content(True)
@@ -286,7 +296,7 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             Dim aspUser As MembershipUser = Membership.GetUser(User.Logon)
 
-            ViewData("ASPPassword") = aspUser.GetPassword()
+            ViewData("ASPPassword") = String.Empty
             ViewData("Divisions") = New SelectList(Divisions, "ID", "Name", "")
             ViewData("Groups") = New SelectList(Groups, "ID", "Name", "")
             ViewData.Model = User
@@ -319,12 +329,13 @@ Namespace CAREWeb.Areas.Security.Controllers
             TryUpdateModel(user, New String() {"FirstName", "LastName", "GroupID", "DivisionID", "DivisionAdmin", "Logon", "PasswordDate", "ForcePasswordChange", "PasswordExpirationDays", "PasswordExpirationDate", "Inactive", "LoggedIn"}, form.ToValueProvider)
 
             If ModelState.IsValid Then
-                If ASPCurNew <> ASPPwd Then
+                If Not String.IsNullOrEmpty(ASPPwd) AndAlso ASPCurNew <> ASPPwd Then
                     aspuser.ChangePassword(ASPCurNew, ASPPwd)
                 End If
+                CAREDataRepository.Entities.SaveChanges()
+            Else
+                Return Content(False)
             End If
-
-            CAREDataRepository.Entities.SaveChanges()
 
             Return Content(True)
         End Function
@@ -340,6 +351,7 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             CAREDataRepository.Entities.DeleteObject(user)
             CAREDataRepository.Entities.SaveChanges()
+            Membership.DeleteUser(user.Logon)
 
             Return Content("User deleted.")
         End Function
