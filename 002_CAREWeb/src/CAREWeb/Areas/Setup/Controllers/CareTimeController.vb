@@ -111,8 +111,8 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
       ' An empty field becomes Nothing. Any other text is converted to Decimal, so non-numeric
       ' input throws before the create runs.
-      Dim hrswork As Decimal? = If(form("HoursStop") = "", Nothing, form("HoursStop"))
-      Dim hrstart As Decimal? = If(form("HoursStart") = "", Nothing, form("HoursStart"))
+      Dim hrswork As Decimal? = If(form("HoursStop") = "", CType(Nothing, Decimal?), CDec(form("HoursStop")))
+      Dim hrstart As Decimal? = If(form("HoursStart") = "", CType(Nothing, Decimal?), CDec(form("HoursStart")))
       ' TempData keeps the result into the next request, where ListContent copies it into
       ' ViewData.
       TempData("DateRangeOverlap") = CareTimeRepository.DateRangeOverlap(hrstart, hrswork, form("CareTimeID"))
