@@ -48,8 +48,9 @@ Namespace CAREWeb.Areas.Setup.Controllers
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
             ' CType throws InvalidCastException for any other record type.
             Dim CertificateReportTypeRecord As CAREData.CertificateReportType = CType(entityRecord, CAREData.CertificateReportType)
-            ' Show is added to the bound list; properties not in PropertyList are never taken from
+            ' Name and Show are added to the bound list; properties not in PropertyList are never taken from
             ' the form.
+            PropertyList.Add("Name")
             PropertyList.Add("Show")
             If TryUpdateModel(CertificateReportTypeRecord, PropertyList.ToArray(), form.ToValueProvider()) Then
                 Return CertificateReportTypeRecord
