@@ -107,7 +107,7 @@ Public Class FamilyFeeScheduleController
 
             ' The list always opens on page 1 with 20 rows, with the full count as the pager
             ' total. The pager route values carry only Page and parentId.
-            Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FamilyFeeSchedule)(lst.AsQueryable, "FamilyFeeScheduleSummary", 1, pageSize, 9, "FamilyFeeSchedule", "ListContentPage", New With {.Page = -1, .parentId = parentId}, True, ItemCount)
+            Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FamilyFeeSchedule)(If(lst, New List(Of FamilyFeeSchedule)).AsQueryable, "FamilyFeeScheduleSummary", 1, pageSize, 9, "FamilyFeeSchedule", "ListContentPage", New With {.Page = -1, .parentId = parentId}, True, ItemCount)
 
             Return View("ListContent", paginatedList)
 
@@ -180,6 +180,7 @@ Public Class FamilyFeeScheduleController
             FamilyFeeScheduleRepository.DeleteFeeSchedule(DescriptionID, EffectiveDate)
         Catch ex As CAREData.ModelValidation.ModelValidationException
             DisplayNotice(ex.Message)
+            Return Content(ex.Message)
         End Try
 
         Return Content(DeleteSuccessMessage)
