@@ -91,7 +91,7 @@ Public Class FoodProgramEligibilityController
 
             ' The list always opens on page 1 with 20 rows. The full count is passed as the pager
             ' total, and the pager links call ListContentPage.
-            Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FoodProgramEligibility)(lst.AsQueryable, "FoodProgramEligibilitySummary", 1, pageSize, 9, "FoodProgramEligibility", "ListContentPage", New With {.Page = -1, .parentId = parentId}, True, ItemCount)
+            Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FoodProgramEligibility)(lst.AsQueryable, "FoodProgramEligibilitySummary", 1, pageSize, 9, "FoodProgramEligibility", "ListContentPage", New With {.Page = -1, .parentId = parentId, .EffectiveDate = EffectiveDate, .IsNew = IsNew}, True, ItemCount)
 
             Return View("ListContent", paginatedList)
 
@@ -131,7 +131,7 @@ Public Class FoodProgramEligibilityController
             ItemCount = lst.Count
         End If
 
-        Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FoodProgramEligibility)(lst.AsQueryable, "FoodProgramEligibilitySummary", Page, pageSize, 9, "FoodProgramEligibility", "ListContentPage", New With {.Page = -1, .parentId = parentId}, True, ItemCount)
+        Dim paginatedList As New Global.CAREWeb.Helpers.PaginatedList(Of FoodProgramEligibility)(lst.AsQueryable, "FoodProgramEligibilitySummary", Page, pageSize, 9, "FoodProgramEligibility", "ListContentPage", New With {.Page = -1, .parentId = parentId, .EffectiveDate = EffectiveDate, .IsNew = IsNew}, True, ItemCount)
 
         Return View("ListContent", paginatedList)
     End Function
