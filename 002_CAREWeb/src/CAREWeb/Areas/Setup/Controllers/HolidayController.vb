@@ -170,7 +170,7 @@ Public Class HolidayController
             ' The Add form is shown again with the bound values and the recorded errors.
             Return View("Add", entityRecord)
         Catch e As Exception
-
+            ProcessSystemError(e)
             'return to add view
             Return View("Add", entityRecord)
         End Try
@@ -228,7 +228,7 @@ Public Class HolidayController
         End If
 
 
-        Dim paginatedList = New Global.CAREWeb.Helpers.PaginatedList(Of CAREData.Holiday)(entityList.AsQueryable(), "HolidaySummary", Page.Value, pageSize, 5, "Holiday", "HolidayListContentPage", New With {
+        Dim paginatedList = New Global.CAREWeb.Helpers.PaginatedList(Of CAREData.Holiday)(If(entityList, New List(Of Holiday)).AsQueryable(), "HolidaySummary", Page.Value, pageSize, 5, "Holiday", "HolidayListContentPage", New With {
                     .Page = -1,
                     .parentID = parentId
                 },
