@@ -177,6 +177,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
         ProcessValidationErrors(ex, PrimaryRepository)
         Return View("Add", NewRecord)
       Catch ex As Exception
+        ProcessSystemError(ex)
         Return View("Add", NewRecord)
       End Try
 
@@ -207,7 +208,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
         Record = RepositoryInterface.New()
         PrimaryRepository.SecurityValidations.CancelValidation = False
         If InlineStyleListing = False Then
-          Return RedirectToAction("Show", New With {.id = Record.ID, .parentId = parentId})
+          Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
         Else
           Return View("Edit", Record)
         End If
@@ -217,7 +218,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
         Record = RepositoryInterface.New()
         PrimaryRepository.SecurityValidations.CancelValidation = False
         If InlineStyleListing = False Then
-          Return RedirectToAction("Show", New With {.id = Record.ID, .parentId = parentId})
+          Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
         Else
           Return View("Edit", Record)
         End If
