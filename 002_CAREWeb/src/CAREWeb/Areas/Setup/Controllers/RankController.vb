@@ -197,11 +197,13 @@ Public Class RankController
 #Region "Delete methods"
     Function DeleteRankSchedule(ByVal EffectiveDate As Date?) As ActionResult
         ' Only validation errors are caught, and they are shown as a notice. The response text is
-        ' DeleteSuccessMessage either way, and other exceptions propagate.
+        ' the validation message on failure and DeleteSuccessMessage otherwise, and other
+        ' exceptions propagate.
         Try
             RankRepository.DeleteRankSchedule(EffectiveDate)
         Catch ex As ModelValidationException
             DisplayNotice(ex.Message)
+            Return Content(ex.Message)
         End Try
         Return Content(DeleteSuccessMessage)
     End Function
