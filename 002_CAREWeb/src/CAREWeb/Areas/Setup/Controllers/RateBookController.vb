@@ -486,7 +486,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
             Dim IsDeleteAble = (From ScheduleDetail In CAREDataRepository.Entities.ScheduleDetails.Include("Schedule")
                                 Where ScheduleDetail.RateBookDetailID = RateBookDetailID _
                                 And (EffectiveDate >= ScheduleDetail.Schedule.StartDate _
-                                And EffectiveDate >= ScheduleDetail.Schedule.StopDate)).FirstOrDefault Is Nothing
+                                And EffectiveDate <= ScheduleDetail.Schedule.StopDate)).FirstOrDefault Is Nothing
             If Not IsDeleteAble Then
                 Return Json(New With {.validate = False}, JsonRequestBehavior.AllowGet)
             End If
@@ -509,8 +509,8 @@ Namespace CAREWeb.Areas.Setup.Controllers
             ClientSideValidations.AddRange(Validator.ClientSideValidations)
             ViewData("ClientSideValidations") = ClientSideValidations
             Dim RateBookDetail As RateBookDetail = New RateBookDetail
-            RateBookDetail.RateBookID = RateBookDetailID
-            RateBookDetail.RateBook = RateBookRepository.Find(RateBookDetailID)
+            RateBookDetail.RateBookID = RateBookID
+            RateBookDetail.RateBook = RateBookRepository.Find(RateBookID)
             ViewData("Description") = RateBookRepository.RateBookDetail_Description(RateBookDetailDisplay - 1, RateBookDetailDisplay)
             ' These are the effective dates already stored for this description in this book and
             ' display.
