@@ -118,7 +118,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
                 Dim dtm As Date = Now
                 If (UseCurrentDate = False) And StartDate.HasValue Then
                     StartDate = StartDate
-                ElseIf (UseCurrentDate = False) And (StartDate.HasValue = False) And (StopDate.HasValue = False) Then
+                ElseIf (UseCurrentDate = False) And (StartDate.HasValue = False) And (StopDate.HasValue = True) Then
                     StartDate = StopDate
                 Else
                     ' In this branch the rate date is the stop date only when the schedule uses
@@ -252,6 +252,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
             Catch ex As ModelValidation.ModelValidationException
                 DisplayNotice(ex.Message)
+                Return Content(ex.Message)
             End Try
 
             'Return equals display message
