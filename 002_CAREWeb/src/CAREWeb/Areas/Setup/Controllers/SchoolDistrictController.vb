@@ -71,12 +71,14 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
     Function Criteria(Optional ByVal id As Integer = 0) As ActionResult
       ViewData("DistrictID") = id
-      ViewData("DistrictName") = GetSchoolDistrict(id).Data.name
+      Dim SchoolDistrict As CAREData.SchoolDistrict = SchoolDistrictRepository.Find(id)
+      ViewData("DistrictName") = If(SchoolDistrict Is Nothing, "", SchoolDistrict.Name)
       Return View("_Criteria")
     End Function
 
     Function GetSchoolDistrict(ByVal ID As Integer) As JsonResult
       Dim SchoolDistrict As CAREData.SchoolDistrict = SchoolDistrictRepository.Find(ID)
+      If SchoolDistrict Is Nothing Then Return Json(Nothing, JsonRequestBehavior.AllowGet)
       Return Json(New With {.id = SchoolDistrict.ID, .name = SchoolDistrict.Name}, JsonRequestBehavior.AllowGet)
     End Function
 
@@ -104,6 +106,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
     ''' <param name="DistrictID"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
+    <HttpPost()>
     Function DeleteSchoolDistrict(ByVal DistrictID As Integer) As JsonResult
       Dim Record As CAREData.SchoolDistrict = SchoolDistrictRepository.Find(DistrictID)
       Dim Success = Nothing
