@@ -85,6 +85,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
         Public Function GetSchoolTrack(ID As Integer) As JsonResult
             Dim Track = SchoolTrackRepository.Find(ID)
+            If Track Is Nothing Then Return Json(Nothing, JsonRequestBehavior.AllowGet)
             Return Json(New With {.id = Track.ID, .name = Track.Name}, JsonRequestBehavior.AllowGet)
         End Function
 
