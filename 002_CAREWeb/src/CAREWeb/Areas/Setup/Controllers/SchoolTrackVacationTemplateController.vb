@@ -70,14 +70,15 @@ Namespace CAREWeb.Areas.Setup.Controllers
       SetClientSideValidations()
       ViewData("parentId") = TemplateID
 
+      Dim TemplateRecord As SchoolTrackVacationTemplate
       Try
-        Dim TemplateRecord = RepositoryInterface.New
+        TemplateRecord = RepositoryInterface.New
       Catch valEx As ModelValidationException
         ProcessValidationErrors(valEx, PrimaryRepository)
         PrimaryRepository.SecurityValidations.CancelValidation = True
-        Dim TemplateRecord = RepositoryInterface.New()
+        TemplateRecord = RepositoryInterface.New()
       End Try
-      Return View("Add")
+      Return View("Add", TemplateRecord)
     End Function
 
     Function ListContentBySchoolTemplateTrackID(TemplateID As Integer) As ActionResult
