@@ -149,6 +149,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
             Catch ex As Exception
 
+                ProcessSystemError(ex)
                 Return View("Add", entity)
 
             End Try
@@ -298,7 +299,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
                 ' the different paginated lists
                 Dim linkExclusiveParameters = New With {.Page = -1, .Display = Display, .parentID = parentId}
 
-                Dim pagedList = New PaginatedList(Of SetupSpecialist_SpecialistListItem)(list.AsQueryable,
+                Dim pagedList = New PaginatedList(Of SetupSpecialist_SpecialistListItem)(If(list IsNot Nothing, list.AsQueryable, New List(Of SetupSpecialist_SpecialistListItem)().AsQueryable),
                                                                        "SpecialistsSummary",
                                                                        1,
                                                                        pageSize,
@@ -348,7 +349,7 @@ Namespace CAREWeb.Areas.Setup.Controllers
             ' the different paginated lists
             Dim linkExclusiveParameters = New With {.Page = -1, .Display = Display, .parentID = parentId}
 
-            Dim pagedList = New PaginatedList(Of SetupSpecialist_SpecialistListItem)(list.AsQueryable,
+            Dim pagedList = New PaginatedList(Of SetupSpecialist_SpecialistListItem)(If(list IsNot Nothing, list.AsQueryable, New List(Of SetupSpecialist_SpecialistListItem)().AsQueryable),
                                                                    "SpecialistsSummary",
                                                                    Page.Value,
                                                                    pageSize,
