@@ -59,7 +59,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 Return View("Add", New ObjectControlProperty())
             Catch ex As Exception
                 ViewData("ErrorSummary") = ex.Message
-                Return RedirectToAction("Show")
+                Return View("Add", New ObjectControlProperty())
             End Try
         End Function
 
@@ -78,10 +78,10 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
             If Len(form.Get("PropertyID")) > 0 Then Model.PropertyID = form.Get("PropertyID")
             If Len(form.Get("PropertyValue")) > 0 Then
                 Dim str() As String
-                ' FormCollection.Get joins every posted PropertyValue input with commas, so each
-                ' slot holds one editor's value. For example, "x,True,..." with PropertyID 1
+                ' FormCollection.GetValues returns every posted PropertyValue input separately, so
+                ' each slot holds one editor's value. For example, "x", "True", ... with PropertyID 1
                 ' stores "True" from slot 1.
-                str = Split(form.Get("PropertyValue"), ",")
+                str = form.GetValues("PropertyValue")
                 ' VB And/Or evaluate both sides, so Model.ObjectControl must be set even when
                 ' PropertyID alone decides the branch. PrintFirstPageOnly with PropertyID 5 is
                 ' tested here, before the other PropertyID 5 names.
@@ -220,7 +220,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 Dim str() As String
                 ' The slot mapping must stay the same as in Create, because both read the same
                 ' posted PropertyValue layout.
-                str = Split(form.Get("PropertyValue"), ",")
+                str = form.GetValues("PropertyValue")
                 If (Model.PropertyID = 1 Or Model.PropertyID = 4 Or Model.PropertyID = 7 Or (Model.PropertyID = 5 And Model.ObjectControl.CARENETControlName = "PrintFirstPageOnly")) Then
                     Model.Value = str(1)
                 ElseIf Model.PropertyID = 5 And Model.ObjectControl.CARENETControlName = "Agency" Then
@@ -249,6 +249,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 ViewData("ErrorSummary") = ex.Message
                 Return View("Edit", Model)
             Catch ex As Exception
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Edit", Model)
             End Try
 
