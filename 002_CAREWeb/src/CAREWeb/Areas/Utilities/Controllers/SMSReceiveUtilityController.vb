@@ -95,9 +95,9 @@ ReceivedDate.ToString
                     SentDate = SentDate & SentAt & ","
 
                     If GroupID <> 3 Then
-                        ErrorMsg = ErrorMsg & Status & " " & Errorname & " " & Errordescription & ","
+                        ErrorMsg = Status & " " & Errorname & " " & Errordescription & ","
                     Else
-                        ErrorMsg = ErrorMsg & Status & " " & Description & ","
+                        ErrorMsg = Status & " " & Description & ","
                     End If
                     LogSMSError(MessageID, SentTo.Remove(0, 1), CDate(SentAt), ErrorMsg, GroupID, 1)
 
