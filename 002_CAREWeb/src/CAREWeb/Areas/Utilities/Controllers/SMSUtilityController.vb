@@ -241,13 +241,13 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                         ' before the number is checked, so contacts without a valid number are
                         ' still logged. MessageIDs starts as Nothing, which concatenates as empty,
                         ' giving for example "12,".
-                        MessageIDs += objcontact.Child.FamilyID.ToString & ","
+                        If objcontact IsNot Nothing Then MessageIDs += objcontact.Child.FamilyID.ToString & ","
                     ElseIf ContactType = "02" Or ContactType = "03" Then
                         objcontact = Me.CAREDataRepository.FamilyRepository(0).Find(ContactID)
-                        MessageIDs += objcontact.ID.ToString & ","
+                        If objcontact IsNot Nothing Then MessageIDs += objcontact.ID.ToString & ","
                     Else
                         objcontact = Me.CAREDataRepository.FamilyContactRepository(0).Find(ContactID)
-                        MessageIDs += objcontact.FamilyID.ToString & ","
+                        If objcontact IsNot Nothing Then MessageIDs += objcontact.FamilyID.ToString & ","
                     End If
                     If Not objcontact Is Nothing Then
                         If ContactType = "01" Then
@@ -261,7 +261,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                         End If
                         If Not mobilenumber Is Nothing Then
                             If Regex.IsMatch(mobilenumber, phoneNumberRegex) Then
-                                phoneNumberList.Add(New With {.[to] = "1" & Regex.Replace(mobilenumber, "[^\d]", "")})
+                                phoneNumberList.Add(New With {.[to] = "1" & Regex.Replace(mobilenumber, "^[01]|[^\d]", "")})
                             End If
                         End If
                     End If
@@ -273,10 +273,10 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                     ' code a provider contact's detail.
                     If ContactType = "02" Then
                         objcontact = Me.CAREDataRepository.ProviderRepository(0).Find(ContactID)
-                        MessageIDs += objcontact.ID.ToString & ","
+                        If objcontact IsNot Nothing Then MessageIDs += objcontact.ID.ToString & ","
                     Else
                         objcontact = Me.CAREDataRepository.providerContactRepository(0).Find(ContactID)
-                        MessageIDs += objcontact.ProviderID.ToString & ","
+                        If objcontact IsNot Nothing Then MessageIDs += objcontact.ProviderID.ToString & ","
                     End If
                     If Not objcontact Is Nothing Then
                         If ContactType = "02" Then
@@ -286,7 +286,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                         End If
                         If Not mobilenumber Is Nothing Then
                             If Regex.IsMatch(mobilenumber, phoneNumberRegex) Then
-                                phoneNumberList.Add(New With {.[to] = "1" & Regex.Replace(mobilenumber, "[^\d]", "")})
+                                phoneNumberList.Add(New With {.[to] = "1" & Regex.Replace(mobilenumber, "^[01]|[^\d]", "")})
                             End If
                         End If
                     End If
