@@ -44,7 +44,8 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
             ' Reads the file posted in the form field "FileUpload1" with EPPlus and turns it into
             ' a table.
-            Dim sheet = (New OfficeOpenXml.ExcelPackage(Request.Files("FileUpload1").InputStream)).ToDataTable
+            Using package As New OfficeOpenXml.ExcelPackage(Request.Files("FileUpload1").InputStream)
+            Dim sheet = package.ToDataTable
             Dim errmsg As String
 
             ' Import reports only success or failure. The Index page is shown again either way,
@@ -56,6 +57,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
                 errmsg = "Error uploading file."
                 DisplayNotice(errmsg)
             End If
+            End Using
 
             Return View("Index")
         End Function
