@@ -265,9 +265,10 @@ Public Class UserController
                     Next
                 End If
 
-                UserRepository.UpdateDivisions(id)
+                UserRepository.UpdateDivisions(userRecord.ID)
             Catch ex As ModelValidationException
                 Dim validationException = ex
+                Throw
             End Try
         Else
             If divisionString IsNot Nothing Then
@@ -279,6 +280,7 @@ Public Class UserController
                 UserRepository.UpdateDivisions(id)
             Catch ex As Exception
                 ViewData("ErrorSummary") = ex.Message
+                Throw
             End Try
         End If
 
