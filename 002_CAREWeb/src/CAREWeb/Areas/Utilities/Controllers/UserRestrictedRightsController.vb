@@ -147,6 +147,10 @@ Public Class UserRestrictedRightsController
 
         Try
             userRestrictedRightsItem = BindModel(userRestrictedRightsItem, form)
+            If Not ModelState.IsValid Then
+                ViewData("ErrorSummary") = String.Join(" ", ModelState.Values.SelectMany(Function(v) v.Errors).Select(Function(e) e.ErrorMessage))
+                Return View("Add", userRestrictedRightsItem)
+            End If
             ' This replaces any bound ID with the form's ObjectID field. When ObjectID is empty,
             ' DefaultIfEmpty is given 0.
             userRestrictedRightsItem.ID = Global.CAREWeb.Utilities.DefaultIfEmpty(form("ObjectID"), 0)
@@ -189,6 +193,10 @@ Public Class UserRestrictedRightsController
         Try
             userRestrictedRightsItem = BindModel(userRestrictedRightsItem, form)
             userRestrictedRightsItem.ID = Global.CAREWeb.Utilities.DefaultIfEmpty(form("ObjectID"), 0)
+            If Not ModelState.IsValid Then
+                ViewData("ErrorSummary") = String.Join(" ", ModelState.Values.SelectMany(Function(v) v.Errors).Select(Function(e) e.ErrorMessage))
+                Return View("Edit", userRestrictedRightsItem)
+            End If
 
             If userRestrictedRightsItem.ObjectTypeID = 0 Then 'Family
                 ' The row is found by the route id and parentId, so it is found even when the form
