@@ -103,7 +103,8 @@ Namespace CAREWeb
                 ProcessValidationErrors(ex, PrimaryRepository)
                 Return View("Add", newEntityRecord)
             Catch ex As Exception
-                ' Any other error redraws Add with the bound values.
+                ' Any other error is reported, then Add is redrawn with the bound values.
+                ProcessSystemError(ex)
                 Return View("Add", newEntityRecord)
             End Try
         End Function
