@@ -276,7 +276,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox3.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox3.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox3.Tag = ""
         Me.TextBox3.Text = "AmountReceived4"
         Me.TextBox3.Top = 0.0!
@@ -424,7 +424,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox12.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox12.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox12.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox12.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox12.Tag = ""
         Me.TextBox12.Text = "AmountReceived5"
         Me.TextBox12.Top = 0.0!
@@ -459,7 +459,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox14.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: center; ddo-char-set: 1"
         Me.TextBox14.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox14.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox14.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox14.Tag = ""
         Me.TextBox14.Text = "DaysOfEnrollment"
         Me.TextBox14.Top = 0.0!
@@ -478,7 +478,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox15.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: center; ddo-char-set: 1"
         Me.TextBox15.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox15.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox15.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox15.Tag = ""
         Me.TextBox15.Text = "DaysOfAttendance"
         Me.TextBox15.Top = 0.0!
@@ -498,7 +498,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox16.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox16.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox16.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox16.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox16.Tag = ""
         Me.TextBox16.Text = "TotalFeesDue"
         Me.TextBox16.Top = 0.0!
@@ -518,7 +518,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox17.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox17.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox17.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox17.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox17.Tag = ""
         Me.TextBox17.Text = "TotalAmountReceived"
         Me.TextBox17.Top = 0.0!
@@ -554,7 +554,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox19.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox19.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox19.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox19.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox19.Tag = ""
         Me.TextBox19.Text = "AmountReceived3"
         Me.TextBox19.Top = 0.0!
@@ -702,7 +702,7 @@ Partial Public Class CD9400Report_Large
         Me.TextBox28.Style = "background-color: White; color: Black; font-size: 6pt; font-weight: normal; text" &
     "-align: right; ddo-char-set: 1"
         Me.TextBox28.SummaryGroup = "GroupDesignationHeader"
-        Me.TextBox28.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox28.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox28.Tag = ""
         Me.TextBox28.Text = "AmountReceived2"
         Me.TextBox28.Top = 0.0!
