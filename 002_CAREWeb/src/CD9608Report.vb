@@ -36,7 +36,9 @@ Public Class CD9608Report
         Me.Fields("ChildName").Value = FixName(Me.Fields("FirstName").Value, Me.Fields("LastName").Value, 0)
         ' A blank address line is left out so no double space appears, e.g. Address1 "12 Main St"
         ' with an empty Address2 gives "12 Main St", one space, then the city, state and zip text.
-        If DefaultIfEmpty(Fields("Address2").Value, "") = "" Then
+        If DefaultIfEmpty(Fields("Address1").Value, "") = "" And DefaultIfEmpty(Fields("Address2").Value, "") = "" Then
+            Me.Fields("AgencyAddress").Value = FixCityStateZip(Fields("City").Value, Fields("State").Value, Fields("ZipCode").Value, False)
+        ElseIf DefaultIfEmpty(Fields("Address2").Value, "") = "" Then
             Me.Fields("AgencyAddress").Value = Nz(Fields("Address1").Value, "") & " " & FixCityStateZip(Fields("City").Value, Fields("State").Value, Fields("ZipCode").Value, False)
         ElseIf DefaultIfEmpty(Fields("Address1").Value, "") = "" Then
             Me.Fields("AgencyAddress").Value = Nz(Fields("Address2").Value, "") & " " & FixCityStateZip(Fields("City").Value, Fields("State").Value, Fields("ZipCode").Value, False)
