@@ -25,14 +25,14 @@ Public Class CDD801BReport_ChildrenSchedule
         '*** Dynamically Set The Height Of Controls In This Detail ***8
         Dim maxHeight As Double = 0
         For Each ctrl As ARControl In Detail1.Controls
-            If ctrl.Height > maxHeight Then
+            If Not ctrl.GetType().Name.Contains("Shape") AndAlso ctrl.Height > maxHeight Then
                 maxHeight = ctrl.Height
             End If
         Next
 
         For Each ctrl As ARControl In Detail1.Controls
             ' Only the box outlines are matched by type name, so text boxes keep their height
-            ' while each box is stretched 0.1 past the tallest control.
+            ' while each box is stretched 0.1 past the tallest other control.
             If ctrl.GetType().Name.Contains("Shape") Then
                 ctrl.Height = maxHeight + 0.1
             End If
