@@ -42,6 +42,10 @@ Partial Public Class CalWORKsCaseloadReport
         Me.Fields.Add("CalWorksAnalyst")
         Me.Fields.Add("VendorCode")
 
+        ' Called here, after the transfer label fields exist, so the column labels and data
+        ' bindings are set before any rows are fetched.
+        SetMonthFields()
+
     End Sub
 
     Private Sub CalWORKsCaseloadReport_FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs) Handles Me.FetchData
@@ -63,14 +67,14 @@ Partial Public Class CalWORKsCaseloadReport
             Me.Fields("Stage3AverageCostOfCare").Value = Me.Fields("TotalStage3Payments").Value / Me.Fields("TotalChildMonthsStage3").Value
 
         End If
-        If Me.Fields("TotalChildMonthsCAPP").Value = 0 Then
+        If Math.Round(Me.Fields("TotalChildMonthsCAPP").Value, 0, MidpointRounding.AwayFromZero) = 0 Then
             Me.Fields("CAPPAverageCostOfCare").Value = 0
         Else
             ' CAPP divides whole-number totals, unlike stages 2 and 3; 1000.5 payments over 2.5
             ' months becomes 1001 / 3, about 333.67.
             Me.Fields("CAPPAverageCostOfCare").Value = Math.Round(Me.Fields("TotalCAPPPayments").Value, 0, MidpointRounding.AwayFromZero) / Math.Round(Me.Fields("TotalChildMonthsCAPP").Value, 0, MidpointRounding.AwayFromZero)
         End If
-        If Me.Fields("TotalChildMonthsCAPPEmergency").Value = 0 Then
+        If Math.Round(Me.Fields("TotalChildMonthsCAPPEmergency").Value, 0, MidpointRounding.AwayFromZero) = 0 Then
             Me.Fields("CAPPEmergencyAverageCostOfCare").Value = 0
         Else
             Me.Fields("CAPPEmergencyAverageCostOfCare").Value = Math.Round(Me.Fields("TotalCAPPEmergencyPayments").Value, 0, MidpointRounding.AwayFromZero) / Math.Round(Me.Fields("TotalChildMonthsCAPPEmergency").Value, 0, MidpointRounding.AwayFromZero)
@@ -161,8 +165,6 @@ Partial Public Class CalWORKsCaseloadReport
 
     Private Sub CalWORKsCaseloadReport_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         Me.Document.Printer.PrinterName = ""
-        ' Called here so the column labels and data bindings are set before any rows are fetched.
-        SetMonthFields()
     End Sub
 
 End Class
