@@ -461,7 +461,7 @@ Partial Public Class CalWORKsCaseloadReport_DetailListing
         Me.txtChildCount.Name = "txtChildCount"
         Me.txtChildCount.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
     "align: left; ddo-char-set: 1"
-        Me.txtChildCount.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.txtChildCount.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.DCount
         Me.txtChildCount.SummaryGroup = "MonthYearHeader"
         Me.txtChildCount.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.txtChildCount.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
