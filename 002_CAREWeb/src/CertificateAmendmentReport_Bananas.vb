@@ -192,6 +192,11 @@ Partial Public Class CertificateAmendmentReport_Bananas
       chkPaidByAgency.Visible = False
       lblPaidByParent.Visible = False
       chkPaidByParent.Visible = False
+    Else
+      lblPaidByAgency.Visible = True
+      chkPaidByAgency.Visible = True
+      lblPaidByParent.Visible = True
+      chkPaidByParent.Visible = True
     End If
   End Sub
 
