@@ -219,6 +219,11 @@ Partial Public Class CertificateAmendmentReport_Bananas_Spanish
             Me.chkPaidByAgency.Visible = False
             Me.lblPaidByParent.Visible = False
             Me.chkPaidByParent.Visible = False
+        Else
+            Me.lblPaidByAgency.Visible = True
+            Me.chkPaidByAgency.Visible = True
+            Me.lblPaidByParent.Visible = True
+            Me.chkPaidByParent.Visible = True
         End If
 
     End Sub
