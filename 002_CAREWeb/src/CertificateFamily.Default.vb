@@ -182,6 +182,11 @@ Partial Public Class CertificateFamilyReport_Default
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
 
         Dim params As New List(Of SqlClient.SqlParameter)
