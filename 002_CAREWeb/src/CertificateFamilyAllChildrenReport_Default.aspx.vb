@@ -183,17 +183,17 @@ Partial Public Class CertificateFamilyAllChildrenReport_Default
         ' This check runs after the block above, so it has the final say over these four time
         ' boxes and txtvarHours. Variable hours replace the fixed start, stop, daily and weekly
         ' values.
-        If Fields("VarHours").Value <> "" Then
+        If Utilities.DefaultIfEmpty(Fields("VarHours").Value, "") <> "" Then
             txtStartTime.Visible = False
             txtStopTime.Visible = False
             txtDailyHours.Visible = False
             txtWeeklyHours.Visible = False
             txtvarHours.Visible = True
         Else
-            txtStartTime.Visible = True
-            txtStopTime.Visible = True
-            txtDailyHours.Visible = True
-            txtWeeklyHours.Visible = True
+            txtStartTime.Visible = varHasData
+            txtStopTime.Visible = varHasData
+            txtDailyHours.Visible = varHasData
+            txtWeeklyHours.Visible = varHasData
             txtvarHours.Visible = False
         End If
 
