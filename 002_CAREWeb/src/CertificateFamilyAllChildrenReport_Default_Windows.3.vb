@@ -78,7 +78,7 @@ Partial Public Class CertificateFamilyAllChildrenReport_Default_Windows
         Fields("FamilyName").Value = Utilities.FixName(Me.Fields("ParentFirstName").Value, Me.Fields("ParentLastName").Value, 1)
         Fields("ChildName").Value = Utilities.FixName(Me.Fields("FirstName").Value, Me.Fields("LastName").Value, 1)
 
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         ' Keeps only the first character of the rate type, and an empty string when it is missing.
         Fields("RateType").Value = Left(Utilities.DefaultIfEmpty(Me.Fields("RateType").Value, ""), 1)
         ' The fixed sentence always appears. Memo follows it on a new line only when Memo is not
@@ -151,17 +151,17 @@ Partial Public Class CertificateFamilyAllChildrenReport_Default_Windows
 
         ' This block runs after the lines above and decides again whether the four time fields are
         ' visible. A non-empty VarHours shows txtvarHours in their place.
-        If Me.Fields("VarHours").Value <> "" Then
+        If Utilities.DefaultIfEmpty(Me.Fields("VarHours").Value, "") <> "" Then
             Me.txtStartTime.Visible = False
             Me.txtStopTime.Visible = False
             Me.txtDailyHours.Visible = False
             Me.txtWeeklyHours.Visible = False
             Me.txtvarHours.Visible = True
         Else
-            Me.txtStartTime.Visible = True
-            Me.txtStopTime.Visible = True
-            Me.txtDailyHours.Visible = True
-            Me.txtWeeklyHours.Visible = True
+            Me.txtStartTime.Visible = isScheduleDetailDataAvailable
+            Me.txtStopTime.Visible = isScheduleDetailDataAvailable
+            Me.txtDailyHours.Visible = isScheduleDetailDataAvailable
+            Me.txtWeeklyHours.Visible = isScheduleDetailDataAvailable
             Me.txtvarHours.Visible = False
         End If
     End Sub
