@@ -68,6 +68,11 @@ Partial Public Class CertificateFamilyAllChildrenReport_Default_Windows
             Me.chkPaidByAgency.Visible = False
             Me.lblPaidByParent.Visible = False
             Me.chkPaidByParent.Visible = False
+        Else
+            Me.lblPaidByAgency.Visible = True
+            Me.chkPaidByAgency.Visible = True
+            Me.lblPaidByParent.Visible = True
+            Me.chkPaidByParent.Visible = True
         End If
 
     End Sub
