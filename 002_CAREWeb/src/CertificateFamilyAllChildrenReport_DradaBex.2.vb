@@ -79,9 +79,8 @@ Partial Public Class CertificateFamilyAllChildrenReport_DradaBex
         ' Trim removes the leading space when the phone is empty. For example, an empty phone with
         ' extension "12" becomes "Ext. 12" rather than " Ext. 12".
         Fields("AgencyPhoneExtension").Value = Trim(sPhone)
-        ' BirthDate must convert to a date. CDate raises an exception for DBNull or text that is
-        ' not a date.
-        Fields("ChildAge").Value = CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         ' The fixed sentence always appears. A non-empty Memo follows it on a new line.
         Fields("MemoOverRMR").Value = "Rates are at or over the Market Rate Maximum." &
                                         IIf(DefaultIfEmpty(Fields("Memo").Value, Nothing) Is Nothing, "", vbCrLf & Fields("Memo").Value)
@@ -230,6 +229,11 @@ Partial Public Class CertificateFamilyAllChildrenReport_DradaBex
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
 
         ' A new subreport and dataset are built for every group footer, so each family costs one
