@@ -29,6 +29,11 @@ Partial Public Class CertificateFamilyReport_Default_Spanish
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
     End Sub
 
