@@ -202,13 +202,18 @@ Partial Public Class CertificateFamilyReport_Default_Windows_Spanish
             txtMemoOverRMR.Visible = False
         End If
 
-        ' A null or zero registration-materials value hides both paid-by pairs. Nothing here sets
-        ' them visible again.
+        ' A null or zero registration-materials value hides both paid-by pairs. Any other value
+        ' shows them.
         If DefaultIfEmpty(txtRegistrationMaterials.Value, 0) = 0 Then
             lblPaidByAgency.Visible = False
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
     End Sub
 
