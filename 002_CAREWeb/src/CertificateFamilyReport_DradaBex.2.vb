@@ -28,12 +28,16 @@ Partial Public Class CertificateFamilyReport_DradaBex
         End If
         'hide Dratarex custom fees if they are $0.00
         If DefaultIfEmpty(txtRegistrationMaterials.Value, 0) = 0 Then
-            ' Nothing sets these back to visible, so once hidden they stay hidden for later
-            ' footers.
+            ' Hidden here; footers with a non-zero fee set them back to visible.
             Me.lblPaidByAgency.Visible = False
             Me.chkPaidByAgency.Visible = False
             Me.lblPaidByParent.Visible = False
             Me.chkPaidByParent.Visible = False
+        Else
+            Me.lblPaidByAgency.Visible = True
+            Me.chkPaidByAgency.Visible = True
+            Me.lblPaidByParent.Visible = True
+            Me.chkPaidByParent.Visible = True
         End If
 
         ' Memo text
