@@ -496,7 +496,7 @@ Partial Public Class CertificateFamilyReport_DradaBex
         Me.txtRegularSum.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
     "8pt; font-weight: normal; text-align: right; ddo-char-set: 1"
         Me.txtRegularSum.SummaryGroup = "ProgramNameHeader"
-        Me.txtRegularSum.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.txtRegularSum.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtRegularSum.Tag = ""
         Me.txtRegularSum.Text = "RegularHours"
         Me.txtRegularSum.Top = 0.0!
@@ -521,7 +521,7 @@ Partial Public Class CertificateFamilyReport_DradaBex
         Me.txtVacationSum.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: " &
     "8pt; font-weight: normal; text-align: right; ddo-char-set: 1"
         Me.txtVacationSum.SummaryGroup = "ProgramNameHeader"
-        Me.txtVacationSum.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.txtVacationSum.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtVacationSum.Tag = ""
         Me.txtVacationSum.Text = "VacationHours"
         Me.txtVacationSum.Top = 0.0!
