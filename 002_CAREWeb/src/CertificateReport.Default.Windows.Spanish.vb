@@ -206,18 +206,18 @@ Partial Public Class CertificateReport_Default_Windows_Spanish
 
         ' Variable hours text takes the place of the start, stop, daily and weekly hour boxes, so
         ' the two sets never show together. This block runs after the one above and overrides its
-        ' setting for those four boxes.
-        If Fields("VarHours").Value <> "" Then
+        ' setting for those four boxes when variable hours are present.
+        If DefaultIfEmpty(Fields("VarHours").Value, "") <> "" Then
             txtStartTime.Visible = False
             txtStopTime.Visible = False
             txtDailyHours.Visible = False
             txtWeeklyHours.Visible = False
             txtvarHours.Visible = True
         Else
-            txtStartTime.Visible = True
-            txtStopTime.Visible = True
-            txtDailyHours.Visible = True
-            txtWeeklyHours.Visible = True
+            txtStartTime.Visible = allOtherDetailsEnabled
+            txtStopTime.Visible = allOtherDetailsEnabled
+            txtDailyHours.Visible = allOtherDetailsEnabled
+            txtWeeklyHours.Visible = allOtherDetailsEnabled
             txtvarHours.Visible = False
         End If
     End Sub
@@ -238,14 +238,20 @@ Partial Public Class CertificateReport_Default_Windows_Spanish
 
         'this part is used to turn off the registration fee checkbox if the registration fee is 0
         If DefaultIfEmpty(txtRegistrationMaterials.Value, 0) = 0 Then
-            ' An empty registration fee counts as 0. These controls are only hidden here and never
-            ' shown again, so they stay hidden for every later provider group.
+            ' An empty registration fee counts as 0. These controls are shown again for any later
+            ' provider group with a non-zero fee.
             lblPaidByAgency.Visible = False
             chkPaidByAgency.Visible = False
 
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
 
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
     End Sub
 
