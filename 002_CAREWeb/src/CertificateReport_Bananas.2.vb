@@ -77,8 +77,8 @@ Partial Public Class CertificateReport_Bananas
 
         Me.Fields("FamilyName").Value = Me.Fields("ParentName").Value
         Me.Fields("ChildName").Value = Me.Fields("ChildName").Value
-        ' BirthDate must hold a date on every record, because CDate does not accept DBNull.
-        Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("ChildAge").Value = ""
         ' Only the first character of RateType is shown; an empty value stays empty.
         Me.Fields("RateType").Value = Left(Utilities.DefaultIfEmpty(Me.Fields("RateType").Value, ""), 1)
         ' The record's Memo goes on a new line after the fixed sentence, and only when Memo is not
@@ -221,13 +221,18 @@ Partial Public Class CertificateReport_Bananas
             txtMemoOverRMR.Visible = False
         End If
 
-        ' An empty or zero registration amount hides the paid-by controls; nothing here shows them
-        ' again.
+        ' An empty or zero registration amount hides the paid-by controls; any other amount shows
+        ' them.
         If Utilities.DefaultIfEmpty(txtRegistrationMaterials.Value, 0) = 0 Then
             lblPaidByAgency.Visible = False
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
     End Sub
 
