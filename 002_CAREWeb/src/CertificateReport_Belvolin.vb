@@ -25,8 +25,12 @@ Partial Public Class CertificateReport_Belvolin
     End Sub
 
     Private Sub CertificateReport_Belvolin_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
-        ' CDate throws if BirthDate is null.
-        Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then
+            Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        Else
+            Me.Fields("ChildAge").Value = ""
+        End If
         Me.Fields("ProviderPhoneFormatted").Value = Utilities.FixPhoneFormat(Utilities.DefaultIfEmpty(Me.Fields("ProviderPhone").Value, ""))
         Me.Fields("ParentPhoneFormatted").Value = Utilities.FixPhoneFormat(Utilities.DefaultIfEmpty(Me.Fields("ParentPhone").Value, ""))
         Me.Fields("SpecialistsPhoneFormatted").Value = Utilities.FixPhoneFormat(Utilities.DefaultIfEmpty(Me.Fields("SpecialistPhone").Value, ""))
@@ -34,12 +38,14 @@ Partial Public Class CertificateReport_Belvolin
         Me.Fields("ProviderAddress").Value = Me.Fields("ProviderAddress1").Value & " " & Me.Fields("ProviderAddress2").Value
         Me.Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("ProviderCity").Value, Me.Fields("ProviderState").Value, Me.Fields("ProviderZipCode").Value, False)
 
-        ' When Variable is null, neither schedule box is set here, so both keep whatever state
-        ' they already had.
+        ' When Variable is null, both schedule boxes are cleared.
         If Me.Fields("Variable").Value IsNot DBNull.Value Then
             Dim Variable As Boolean = CBool(Me.Fields("Variable").Value)
             chckSetSched.Checked = Not Variable
             chckSchedVar.Checked = Variable
+        Else
+            chckSetSched.Checked = False
+            chckSchedVar.Checked = False
         End If
 
         ' CInt throws on a null ProviderTypeCode. Codes 0 and below count as family child care,
