@@ -28,6 +28,11 @@ Partial Public Class CertificateReport_Default_Spanish
 			chkPaidByAgency.Visible = False
 			lblPaidByParent.Visible = False
 			chkPaidByParent.Visible = False
+		Else
+			lblPaidByAgency.Visible = True
+			chkPaidByAgency.Visible = True
+			lblPaidByParent.Visible = True
+			chkPaidByParent.Visible = True
 		End If
 
 	End Sub
