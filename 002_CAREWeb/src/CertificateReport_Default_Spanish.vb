@@ -189,17 +189,17 @@ Partial Public Class CertificateReport_Default_Spanish
         ' This block runs after the schedule detail toggle, so its settings for the four time
         ' boxes and txtvarHours are the ones that take effect. A non-empty VarHours shows
         ' txtvarHours in place of the start, stop, daily and weekly hours.
-        If Me.Fields("VarHours").Value <> "" Then
+        If Utilities.DefaultIfEmpty(Me.Fields("VarHours").Value, "") <> "" Then
             Me.txtStartTime.Visible = False
             Me.txtStopTime.Visible = False
             Me.txtDailyHours.Visible = False
             Me.txtWeeklyHours.Visible = False
             Me.txtvarHours.Visible = True
         Else
-            Me.txtStartTime.Visible = True
-            Me.txtStopTime.Visible = True
-            Me.txtDailyHours.Visible = True
-            Me.txtWeeklyHours.Visible = True
+            Me.txtStartTime.Visible = isScheduleDetail
+            Me.txtStopTime.Visible = isScheduleDetail
+            Me.txtDailyHours.Visible = isScheduleDetail
+            Me.txtWeeklyHours.Visible = isScheduleDetail
             Me.txtvarHours.Visible = False
         End If
 
