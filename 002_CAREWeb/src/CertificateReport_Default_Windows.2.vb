@@ -19,13 +19,18 @@ Partial Public Class CertificateReport_Default_Windows
             txtMemoOverRMR.Visible = False
         End If
 
-        ' The four "paid by" controls are only ever hidden here. Nothing in this handler makes
-        ' them visible again.
+        ' The four "paid by" controls are hidden here when there are no registration materials
+        ' and shown again otherwise.
         If (Utilities.DefaultIfEmpty(txtRegistrationMaterials.Value, 0) = 0) Then
             lblPaidByAgency.Visible = False
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
 
     End Sub
