@@ -118,8 +118,8 @@ Partial Public Class CertificateReport_Default_Windows
 
         Fields("ChildName").Value = Fields("ChildName").Value
 
-        ' BirthDate must hold a value, because CDate cannot convert a null.
-        Fields("ChildAge").Value = CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
 
         ' Keeps only the first character of the rate type, so "Full" becomes "F". An empty value
         ' stays empty.
@@ -263,17 +263,17 @@ Partial Public Class CertificateReport_Default_Windows
         ' Runs after the schedule-detail check, so this decides the visibility of the start, stop,
         ' daily and weekly hour boxes. A non-empty VarHours shows the variable-hours text in their
         ' place.
-        If Fields("VarHours").Value <> "" Then
+        If Utilities.DefaultIfEmpty(Fields("VarHours").Value, "") <> "" Then
             txtStartTime.Visible = False
             txtStopTime.Visible = False
             txtDailyHours.Visible = False
             txtWeeklyHours.Visible = False
             txtvarHours.Visible = True
         Else
-            txtStartTime.Visible = True
-            txtStopTime.Visible = True
-            txtDailyHours.Visible = True
-            txtWeeklyHours.Visible = True
+            txtStartTime.Visible = bHasScheduleDetail
+            txtStopTime.Visible = bHasScheduleDetail
+            txtDailyHours.Visible = bHasScheduleDetail
+            txtWeeklyHours.Visible = bHasScheduleDetail
             txtvarHours.Visible = False
         End If
 
