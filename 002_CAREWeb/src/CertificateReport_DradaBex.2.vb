@@ -17,8 +17,8 @@ Partial Public Class CertificateReport_DradaBex
             AgencyPhone &= " Ext. " & Extension
         End If
         Fields("AgencyPhoneExtension").Value = Trim(AgencyPhone)
-        ' CDate throws on DBNull, so every record needs a birth date.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         Fields("MemoOverRMR").Value = "Rates are at or over the Market Rate Maximum." & IIf(Utilities.DefaultIfEmpty(Fields("Memo").Value, Nothing) Is Nothing, "", vbCrLf & Fields("Memo").Value)
         Fields("ProviderAddress").Value = Fields("ProviderAddress1").Value & " " & Fields("ProviderAddress2").Value & " " & Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, False)
         ' This overwrites the field it reads, e.g. "Weekly" becomes "Weekly:". IIf evaluates both
@@ -31,6 +31,8 @@ Partial Public Class CertificateReport_DradaBex
         Else
             CoPayFooter.Visible = False
         End If
+
+        LogoImage.Image = Nothing
 
         ' Checking the field before its value guards against a data source with no Image column.
         If Fields("Image") IsNot Nothing AndAlso Fields("Image").Value IsNot System.DBNull.Value Then
