@@ -28,8 +28,8 @@ Public Class CertificateReport_ELRATIA
         Me.Fields("SecondaryParentName").Value = Utilities.FixName(Me.Fields("SecondaryFirstName").Value, Me.Fields("SecondaryLastName").Value, 1)
         Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("ChildFirstName").Value, Me.Fields("ChildLastName").Value, 1)
         Me.Fields("SpecialistName").Value = Utilities.FixName(Me.Fields("SpecialistFirstName").Value, Me.Fields("SpecialistLastName").Value, 1)
-        ' BirthDate must hold a date, because CDate fails on a null value.
-        Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("ChildAge").Value = ""
         Me.Fields("AgencyAddress").Value = Me.Fields("Address1").Value & " " & Me.Fields("Address2").Value
         Me.Fields("ProviderMainAddress").Value = Me.Fields("ProviderAddress1").Value & " " & Me.Fields("ProviderAddress2").Value
         Me.Fields("ProviderMailingAddress").Value = Me.Fields("MailAddress1").Value & " " & Me.Fields("MailAddress2").Value
@@ -39,6 +39,7 @@ Public Class CertificateReport_ELRATIA
         Me.Fields("ConHours").Value = Me.Fields("ContractedHours").Value & " hours per week"
         Me.txtHello.Value = Me.Fields("hello").Value
         'Insert Agency Logo
+        Me.LogoImage.Image = Nothing
         If Me.Fields("Image") IsNot Nothing Then
             If Me.Fields("Image").Value IsNot DBNull.Value Then
                 Dim myImage As System.Drawing.Image
@@ -46,8 +47,8 @@ Public Class CertificateReport_ELRATIA
 
                 arrImage = CType(Me.Fields("Image").Value, Byte())
 
-                ' The logo is only ever replaced, never cleared, so a record without an image
-                ' keeps the previous record's logo.
+                ' The logo is cleared for each record, so a record without an image
+                ' shows no logo.
                 If arrImage.Length > 1 Then
                     myImage = System.Drawing.Image.FromStream(New MemoryStream(arrImage))
                     Me.LogoImage.Image = myImage
@@ -65,8 +66,8 @@ Public Class CertificateReport_ELRATIA
     End Sub
     Private Sub Detail_Format(sender As Object, e As EventArgs) Handles Detail.Format
         ' Hides the weekday when it repeats the previous detail row, so a day with several
-        ' schedule rows shows its name once. The remembered value is never reset, so it carries
-        ' across groups and pages.
+        ' schedule rows shows its name once. The remembered value is cleared when a new group
+        ' or page starts.
         If Me.txtWeekDay.Text = regularWeekdayValue Then
             Me.txtWeekDay.Visible = False
         Else
@@ -74,5 +75,12 @@ Public Class CertificateReport_ELRATIA
         End If
 
         regularWeekdayValue = Me.txtWeekDay.Text
+    End Sub
+    Private Sub CertificateReport_ELRATIA_PageStart(sender As Object, e As EventArgs) Handles Me.PageStart
+        regularWeekdayValue = Nothing
+    End Sub
+    Private Sub PaymentTypeHeader_Format(sender As Object, e As EventArgs) Handles PaymentTypeHeader.Format
+        ' The innermost group: a new child, certificate or payment type starts its rows afresh.
+        regularWeekdayValue = Nothing
     End Sub
 End Class
