@@ -66,8 +66,8 @@ Partial Public Class CertificateReport_TALREVAN_Spanish
     Private WithEvents txtFooterAgency6_Address As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label107 As GrapeCity.ActiveReports.SectionReportModel.Label
     ''' <summary>
-    ''' Filled in FetchData only when the Image field holds usable bytes. Otherwise nothing here
-    ''' assigns it.
+    ''' Filled in FetchData only when the Image field holds usable bytes. Otherwise FetchData
+    ''' clears it.
     ''' </summary>
     Private WithEvents LogoImage As GrapeCity.ActiveReports.SectionReportModel.Picture
 
@@ -108,11 +108,12 @@ Partial Public Class CertificateReport_TALREVAN_Spanish
         ' AndAlso matters here: the field may be absent, so .Value is read only after the Nothing
         ' check. The DBNull check must come before the Byte() assignment, since a null column
         ' cannot be assigned to a byte array.
+        Me.LogoImage.Image = Nothing
         If Me.Fields("Image") IsNot Nothing AndAlso Me.Fields("Image").Value IsNot System.DBNull.Value Then
             Dim ImageByte() As Byte
             ImageByte = Me.Fields("Image").Value
 
-            ' An empty or single-byte array is skipped. The logo is then left as it was, and
+            ' An empty or single-byte array is skipped. The logo then stays cleared, and
             ' Image.FromStream is not tried on data too short to decode.
             If ImageByte.Length > 1 Then
                 ' The stream is deliberately not disposed. GDI+ needs the source stream kept open
