@@ -1700,7 +1700,7 @@ Partial Class CertificateReport_ZenvoTra
         Me.Label23.Top = 0.46!
         Me.Label23.Width = 2.783!
         'TextBox12
-        Me.TextBox12.DataField = "MailAddress1"
+        Me.TextBox12.DataField = "Address1"
         Me.TextBox12.Height = 0.145!
         Me.TextBox12.Left = 5.096!
         Me.TextBox12.Name = "TextBox12"
@@ -1711,7 +1711,7 @@ Partial Class CertificateReport_ZenvoTra
         Me.TextBox12.Top = 0.64!
         Me.TextBox12.Width = 2.783002!
         'TextBox13
-        Me.TextBox13.DataField = "MailAgencyCSZ"
+        Me.TextBox13.DataField = "AgencyCSZ"
         Me.TextBox13.Height = 0.145!
         Me.TextBox13.Left = 5.096!
         Me.TextBox13.Name = "TextBox13"

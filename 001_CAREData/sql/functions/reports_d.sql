@@ -2388,7 +2388,8 @@ RETURNS TABLE ("ProgramCostCenter" text, "CareTime" text, "RateType" text, "SunH
                "ChildName" text, "BirthDate" timestamp, "ProgramCode" text, "ProviderAPID" text, "MailAddress1" text, "MailAgencyCSZ" text,
                "SpecialistName" text, "ProviderPhone" text, "ParentHomePhone" text, "ParentWorkPhoneExtension" text, "ParentWorkPhone" text,
                "SpecialistPhone" text, "AgencyPhone" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
-               "ProviderState" text, "ProviderZipCode" text, "CoPay" boolean, "Memo" text, "Image" bytea, "AgencyRepImage" text)
+               "ProviderState" text, "ProviderZipCode" text, "CoPay" boolean, "Memo" text, "Image" bytea, "AgencyRepImage" text,
+               "Address1" text, "AgencyCSZ" text)
 LANGUAGE sql STABLE AS $$
     SELECT (SELECT g."CostCenter" FROM "tblProgram" g WHERE g."ProgramID" = (b.d1)."ProgramID"), (SELECT x."CareTime" FROM "tlkpCareTime" x
            WHERE x."CareTimeID" = 1), (SELECT x."RateType" FROM "tlkpRateType" x WHERE x."RateTypeID" = (b.d1)."RateTypeID"),
@@ -2404,7 +2405,7 @@ LANGUAGE sql STABLE AS $$
            (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode", (b.n)."SpecialistName", (b.p)."Phone", (b.f)."PrimaryHomePhone", NULL::text,
            (b.f)."PrimaryWorkPhone", (b.n)."SpecialistPhone", (b.a)."Phone", (b.n)."ProviderAddress1", (b.n)."ProviderAddress2", (b.n)."ProviderCity",
            (b.n)."ProviderState", (b.n)."ProviderZipCode", coalesce((b.d1)."FullTimeCoPay", 0) <> 0 OR coalesce((b.d1)."PartTimeCoPay", 0) <> 0, (b.n)."Memo",
-           (b.n)."Image", (b.ci)."Image"
+           (b.n)."Image", (b.ci)."Image", (b.a)."Address1", (b.a)."City" || ', ' || (b.a)."State" || ' ' || (b.a)."ZipCode"
     FROM "rptdCertificateBase"("criCertificateID") b
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE NOT d."Vacation" ORDER BY d."N" LIMIT 1) r ON true
     LEFT JOIN LATERAL (SELECT * FROM "rptdScheduleDays"((b.n)."ScheduleID") d WHERE d."Vacation" ORDER BY d."N" LIMIT 1) v ON true
