@@ -11,7 +11,7 @@ Partial Public Class CertificateReport_ZenvoTra
     Private Sub CertificateReport_ZenvoTra_FetchData(ByVal sender As Object, ByVal eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
 
         'Calculate Child's Age
-        Me.Fields.Item("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields.Item("BirthDate").Value))
+        If Me.Fields.Item("BirthDate").Value IsNot DBNull.Value Then Me.Fields.Item("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields.Item("BirthDate").Value)) Else Me.Fields.Item("ChildAge").Value = ""
 
         'Format P1 Fields
         Me.Fields.Item("ProviderPhoneFormatted").Value = Utilities.FixPhoneFormat(Utilities.DefaultIfEmpty(Me.Fields.Item("ProviderPhone").Value, ""))
@@ -53,6 +53,8 @@ Partial Public Class CertificateReport_ZenvoTra
             ' Only the exact "data:image/png;base64," prefix is removed before decoding; any other
             ' prefix or non-Base64 text makes FromBase64String throw.
             Me.Fields.Item("Signature").Value = Convert.FromBase64String(Me.Fields.Item("AgencyRepImage").Value.ToString().Replace("data:image/png;base64,", ""))
+        Else
+            Me.Fields.Item("Signature").Value = Nothing
         End If
     End Sub
 
