@@ -250,6 +250,8 @@ Public Class CertificateReport_FixedFees
     ''' </summary>
     Private Sub CertificateReport_FixedFees_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
         'dratarex "paidbyagency" hidden field = the Not PaidByParent
-        Fields("PaidByAgency").Value = Not (DefaultIfEmpty(Fields("PaidByParent").Value, True))
+        ' A missing PaidByParent counts as paid by parent (as in the other certificate layouts), and its box shows so.
+        Fields("PaidByParent").Value = DefaultIfEmpty(Fields("PaidByParent").Value, True)
+        Fields("PaidByAgency").Value = Not (Fields("PaidByParent").Value)
     End Sub
 End Class
