@@ -11,6 +11,7 @@ Public Class CheckReport_QUADELIO
   Private Sub CheckReport_QUADELIO_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
     ' Computed fields are declared once here, so FetchData can fill them for each record.
     Me.Fields.Add("AgencyPhoneFormat")
+    Me.Fields.Add("AgencyCityStateZip")
     Me.Fields.Add("BankCityStateZip")
     Me.Fields.Add("CheckNumberFormat")
     Me.Fields.Add("CheckNumberMICR")
