@@ -1089,8 +1089,8 @@ Public Class CheckReport_SelriTor
             txtFinalTotal.Visible = IIf(txtPageCounter.Value = txtLastpage.Value, True, False)
         End If
 
-        ' On even page numbers the total always shows, whatever the branch above decided.
-        If (Me.PageNumber Mod 2 = 0) Then
+        ' On even page numbers the total shows when the check number differs from the previous one.
+        If ((Me.PageNumber Mod 2 = 0) And (currentCheckNumberFooter <> Utilities.DefaultIfEmpty(txtCheckNumber.Value, 0))) Then
             lblCheckTotal.Visible = True
             txtFinalTotal.Visible = True
         End If
