@@ -1964,7 +1964,7 @@ Partial Public Class ChildEmergencyContactInfoReport
         'TextBox45
         '
         Me.TextBox45.CanGrow = false
-        Me.TextBox45.DataField = "SecondaryParentFirstName"
+        Me.TextBox45.DataField = ""
         Me.TextBox45.Height = 0.1859999!
         Me.TextBox45.Left = 4.792!
         Me.TextBox45.Name = "TextBox45"
@@ -2104,7 +2104,7 @@ Partial Public Class ChildEmergencyContactInfoReport
         'TextBox48
         '
         Me.TextBox48.CanGrow = false
-        Me.TextBox48.DataField = "SecondaryParentFirstName"
+        Me.TextBox48.DataField = ""
         Me.TextBox48.Height = 0.1859999!
         Me.TextBox48.Left = 4.792!
         Me.TextBox48.Name = "TextBox48"
