@@ -71,9 +71,12 @@ Public Module DataGridHelper_Sorting
         ' Pager
         Dim currentPageIndex As Integer = CInt(helper.ViewContext.RouteData.Values("Page"))
 
-        ' The page size is fixed at 10 and the sort at "ID". Every item passed in is rendered as a
+        ' The page size is fixed at 10 and the sort defaults to "ID". Every item passed in is rendered as a
         ' row, so any slicing must happen before this call.
-        Dim pagedItems As New PagedList(Of T)(items, currentPageIndex, 10, items.Count, "ID")
+        Dim sortExpression As String = CStr(helper.ViewContext.RouteData.Values("sort"))
+        If String.IsNullOrEmpty(sortExpression) Then sortExpression = helper.ViewContext.HttpContext.Request.QueryString("sort")
+        If String.IsNullOrEmpty(sortExpression) Then sortExpression = "ID"
+        Dim pagedItems As New PagedList(Of T)(items, currentPageIndex, 10, items.Count, sortExpression)
 
         RenderPagerRow(Of T)(helper, writer, pagedItems, columns.Count())
 
