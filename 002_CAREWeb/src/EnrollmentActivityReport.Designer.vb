@@ -1288,4 +1288,27 @@ Partial Class EnrollmentActivityReport
     Private WithEvents ProviderNameFooter As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
     Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+
+    Private Sub GrandTotalFooter_FormatTurnover(ByVal sender As Object, ByVal e As System.EventArgs) Handles GrandTotalFooter.Format
+        SetTurnoverTotal(Me.TextBox4, Me.TextBox1, Me.TextBox2, Me.TextBox6)
+    End Sub
+
+    Private Sub AgencyIDFooter_FormatTurnover(ByVal sender As Object, ByVal e As System.EventArgs) Handles AgencyIDFooter.Format
+        SetTurnoverTotal(Me.TextBox13, Me.TextBox9, Me.TextBox10, Me.TextBox11)
+    End Sub
+
+    Private Sub ProviderIDFooter_FormatTurnover(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProviderIDFooter.Format
+        SetTurnoverTotal(Me.TextBox19, Me.TextBox15, Me.TextBox16, Me.TextBox17)
+    End Sub
+
+    Private Sub SetTurnoverTotal(ByVal rate As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal beginning As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal entries As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal lefts As GrapeCity.ActiveReports.SectionReportModel.TextBox)
+        Dim b As Double = If(IsNumeric(beginning.Value), CDbl(beginning.Value), 0)
+        Dim en As Double = If(IsNumeric(entries.Value), CDbl(entries.Value), 0)
+        Dim l As Double = If(IsNumeric(lefts.Value), CDbl(lefts.Value), 0)
+        If b > 0 Then
+            rate.Value = (en + l) / b
+        Else
+            rate.Value = Nothing
+        End If
+    End Sub
 End Class
