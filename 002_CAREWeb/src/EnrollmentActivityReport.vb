@@ -17,6 +17,8 @@ Public Class EnrollmentActivityReport
         ' 0.5, and ending enrollment is 10 + 3 - 2 = 11.
         If (Me.Fields("BeginningEnrollment").Value) > 0 Then
             Me.Fields("TurnoverRate").Value = ((Me.Fields("Entries").Value + Me.Fields("Lefts").Value) / Me.Fields("BeginningEnrollment").Value)
+        Else
+            Me.Fields("TurnoverRate").Value = Nothing
         End If
 
     End Sub
