@@ -374,7 +374,7 @@ Partial Public Class EnrollmentActivityReport_Program
         Me.Text147.OutputFormat = resources.GetString("Text147.OutputFormat")
         Me.Text147.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: bold; text-a" &
     "lign: center"
-        Me.Text147.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Text147.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.None
         Me.Text147.Tag = ""
         Me.Text147.Text = "=IIf([txtGrandTotalBeginningEnrollment]<>0,([txtGrandTotalEntries]+[txtGrandTotallef" &
     "ts])/[txtGrandTotalBeginningEnrollment],"""")"
@@ -455,4 +455,13 @@ Partial Public Class EnrollmentActivityReport_Program
     Friend WithEvents Text146 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Friend WithEvents Text147 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Friend WithEvents Text148 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    Private Sub ReportFooter_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReportFooter.Format
+        Dim beginning As Double = Convert.ToDouble(Me.txtGrandTotalBeginningEnrollment.Value)
+        If beginning <> 0 Then
+            Me.Text147.Value = (Convert.ToDouble(Me.txtGrandTotalEntries.Value) + Convert.ToDouble(Me.txtGrandTotalLefts.Value)) / beginning
+        Else
+            Me.Text147.Value = ""
+        End If
+    End Sub
 End Class
