@@ -11,6 +11,8 @@ Public Class EnrollmentActivityReport_Program
         ' 2 lefts gives turnover (3+2)/10 = 0.5.
         If Me.Fields("BeginningEnrollment").Value > 0 Then
             Me.Fields("ProgramTurnover").Value = (Me.Fields("Entries").Value + Me.Fields("Lefts").Value) / Me.Fields("BeginningEnrollment").Value
+        Else
+            Me.Fields("ProgramTurnover").Value = Nothing
         End If
 
     End Sub
