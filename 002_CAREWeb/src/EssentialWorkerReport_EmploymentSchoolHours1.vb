@@ -5,12 +5,16 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 
 Public Class EssentialWorkerReport_EmploymentSchoolHours1
 
+    Private originalHeights As Single()
+
     Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
 
         Dim days = New Double() {Me.Fields("Monday").Value.ToString().Length, Me.Fields("Tuesday").Value.ToString().Length,
                 Me.Fields("Wednesday").Value.ToString().Length, Me.Fields("Thursday").Value.ToString().Length, Me.Fields("Friday").Value.ToString().Length, Me.Fields("Saturday").Value.ToString().Length, Me.Fields("Sunday").Value.ToString().Length}
         Dim longest As Double
         longest = days.Max
+        Dim cells = New ARControl() {txtMonday, txtTuesday, txtWednesday, txtThursday, txtFriday, txtSaturday, txtSunday, lblDays, boxDates}
+        If originalHeights Is Nothing Then originalHeights = cells.Select(Function(c) c.Height).ToArray()
 
 
         ' Over 20 characters in any day, all seven cells grow together so the row stays even. The
@@ -26,7 +30,10 @@ Public Class EssentialWorkerReport_EmploymentSchoolHours1
             txtSunday.Height = 0.26
             lblDays.Height = 0.43
             boxDates.Height = 0.43
-
+        Else
+            For i = 0 To cells.Length - 1
+                cells(i).Height = originalHeights(i)
+            Next
         End If
 
     End Sub
