@@ -22,6 +22,17 @@ Public Class EssentialWorkerReport_EmploymentSchoolHours2
             ' 0.43 is the 0.1667 header row plus the 0.26 hour row.
             Me.lblDays.Height = 0.43
             Me.boxDates.Height = 0.43
+        Else
+            Me.txtMonday.Height = 0.125
+            Me.txtTuesday.Height = 0.125
+            Me.txtWednesday.Height = 0.125
+            Me.txtThursday.Height = 0.125
+            Me.txtFriday.Height = 0.125
+            Me.txtSaturday.Height = 0.125
+            Me.txtSunday.Height = 0.125
+            ' 0.2917 is the 0.1667 header row plus the 0.125 hour row.
+            Me.lblDays.Height = 0.2917
+            Me.boxDates.Height = 0.2917
 
         End If
 
