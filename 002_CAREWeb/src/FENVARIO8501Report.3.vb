@@ -376,7 +376,7 @@ Partial Public Class FENVARIO8501Report
         CType(Me.TextBox5, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0.9160001!
         CType(Me.TextBox5, GrapeCity.ActiveReports.SectionReportModel.ARControl).Width = 1.041667!
         Me.TextBox4.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
-        CType(Me.TextBox4, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = " CurrentDaysOfOperation"
+        CType(Me.TextBox4, GrapeCity.ActiveReports.SectionReportModel.ARControl).DataField = "CurrentDaysOfOperation"
         CType(Me.TextBox4, GrapeCity.ActiveReports.SectionReportModel.ARControl).Height = 0.167!
         CType(Me.TextBox4, GrapeCity.ActiveReports.SectionReportModel.ARControl).Left = 5.187!
         CType(Me.TextBox4, GrapeCity.ActiveReports.SectionReportModel.ARControl).Name = "TextBox4"
