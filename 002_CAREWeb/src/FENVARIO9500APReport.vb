@@ -52,10 +52,12 @@ Partial Public Class FENVARIO9500APReport
     Private Sub FENVARIO9500APReport_FetchData(sender As Object, eArgs As FetchEventArgs) Handles Me.FetchData
 
         ' The month and the day must both be non-empty. If either is missing, ReportMonthEnding is
-        ' not assigned for this record, so a partial date such as "6/" is never produced.
+        ' set to empty for this record, so a partial date such as "6/" is never produced.
         If Utilities.DefaultIfEmpty(Fields("ReportMonth").Value, "").ToString() <> "" And Utilities.DefaultIfEmpty(Fields("ReportDay").Value, "").ToString() <> "" Then
             ' The result holds a month and day with no year, so month 6 and day 30 give "6/30".
             Fields("ReportMonthEnding").Value = Fields("ReportMonth").Value & "/" & Fields("ReportDay").Value
+        Else
+            Fields("ReportMonthEnding").Value = ""
         End If
 
         ' Value is typed Object, so this addition is late-bound and its result depends on the
