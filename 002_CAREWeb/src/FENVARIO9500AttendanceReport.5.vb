@@ -249,7 +249,7 @@ Partial Public Class FENVARIO9500AttendanceReport
         ToddlerYrsCurrentPeriod = txtCurrentPeriod.Value
         ToddlerYrsFiscal = txtFiscalYear.Value
         ToddlerYrsTotal = txtTotal.Value
-      Case "001"
+      Case "01"
         ThreeAnd4YrsPriorPeriod = txtPriorPeriod.Value
         ThreeAnd4YrsCurrentPeriod = txtCurrentPeriod.Value
         ThreeAnd4YrsFiscal = txtFiscalYear.Value
