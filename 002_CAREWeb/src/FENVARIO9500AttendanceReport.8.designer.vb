@@ -197,7 +197,7 @@ Partial Public Class FENVARIO9500AttendanceReport
         Me.TextBox5.Top = 0.9160001!
         Me.TextBox5.Width = 1.041667!
         Me.TextBox4.CurrencyCulture = New System.Globalization.CultureInfo("en-US")
-        Me.TextBox4.DataField = " CurrentDaysOfOperation"
+        Me.TextBox4.DataField = "CurrentDaysOfOperation"
         Me.TextBox4.Height = 0.167!
         Me.TextBox4.Left = 5.187!
         Me.TextBox4.Name = "TextBox4"
