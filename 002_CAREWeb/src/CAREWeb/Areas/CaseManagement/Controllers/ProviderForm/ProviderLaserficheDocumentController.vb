@@ -149,6 +149,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 DisplayNotice(ex.Message)
                 Return RedirectToAction("Documents", "Provider", New With {.id = parentId})
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", entityRecord)
             End Try
         End Function
