@@ -237,6 +237,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ViewData("NeedList") = CustomNeedList().Content
                 Return View("Add", record)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", record)
 
             End Try
@@ -448,7 +449,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ' A schedule is written only when the family has no report date, when no EffectiveDate
             ' is posted, or when the posted date is on or after the latest report date. An earlier
             ' date is refused with the lock message below.
-            If lastReportDate = Nothing Or form("EffectiveDate") Is Nothing Or CDate(form("EffectiveDate")) >= CDate(lastReportDate) Then
+            If lastReportDate = Nothing OrElse String.IsNullOrEmpty(form("EffectiveDate")) OrElse CDate(form("EffectiveDate")) >= CDate(lastReportDate) Then
 
                 Try
                     ' isCopy is checked before Mode, so a copy always takes this branch. It reads
@@ -566,7 +567,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                         Next
                     End If
                 Catch ex As Exception
-
+                    Throw
                 End Try
             Else
                 ' This throw is outside the Try, so it reaches the caller, whose
