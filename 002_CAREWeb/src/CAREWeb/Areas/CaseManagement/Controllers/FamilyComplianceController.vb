@@ -156,6 +156,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ' The new reminder ID is returned as plain text for the calling page.
                 Return Content(_FamilyReminder.ID)
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", New FamilyCompliance)
             End Try
         End Function
@@ -198,6 +199,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Return RedirectToAction("ListContent", New With {.FamilyID = _FamilyCompliance.FamilyID})
 
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return View("Add", New FamilyCompliance)
             End Try
         End Function
