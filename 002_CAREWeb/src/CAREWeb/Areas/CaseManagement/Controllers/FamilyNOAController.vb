@@ -816,6 +816,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Try
                 _FamilyNOARepository.UpdateDocuments(id, assignedDocuments, parentID)
+                ViewData("AssignedDocuments") = _FamilyNOARepository.RequiredDocuments(id, DefaultIfEmpty(CInt(form("LanguageID")), 2), True)
+                ViewData("UnassignedDocuments") = _FamilyNOARepository.RequiredDocuments(id, DefaultIfEmpty(CInt(form("LanguageID")), 2), False)
                 Return View("RequiredDocumentSelector")
             Catch ex As Exception
                 ViewData("ErrorSummary") = ex.Message
