@@ -177,6 +177,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
       End Try
     End Function
 
+    <HttpPost>
     Public Function UpdateMessageViewStatus(id As Integer, viewed As Boolean) As System.Web.Mvc.JsonResult
       Dim caseNote As FamilyCaseNote = FamilyCaseNoteRepository.Find(id)
       caseNote.Viewed = viewed
