@@ -242,9 +242,9 @@ Public Class AgencyController
             PrimaryRepository.SecurityValidations.CancelValidation = False
 
             If InlineStyleListing = False Then
-                ' After a failed Find, the redirect uses the ID of a blank entity, not the
-                ' requested id.
-                Return RedirectToAction("Show", New With {.id = foundEntity.ID, .parentId = parentId})
+                ' After a failed Find, the redirect uses the requested id, not the ID of the
+                ' blank entity.
+                Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
             Else
                 Return View("Edit", foundEntity)
             End If
@@ -254,7 +254,7 @@ Public Class AgencyController
             foundEntity = RepositoryInterface.New()
             PrimaryRepository.SecurityValidations.CancelValidation = False
             If InlineStyleListing = False Then
-                Return RedirectToAction("Show", New With {.id = foundEntity.ID, .parentId = parentId})
+                Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
             Else
                 Return View("Edit", foundEntity)
             End If
