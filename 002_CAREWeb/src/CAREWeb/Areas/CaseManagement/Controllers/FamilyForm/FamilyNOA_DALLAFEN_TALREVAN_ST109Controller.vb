@@ -150,9 +150,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.FamilyForm
                 'Turn Off Cancellation - passing false here resulted in the FIRST request for a record failing..
                 Me.PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    ' The id in this redirect comes from the blank record, not from the requested
-                    ' id.
-                    Return RedirectToAction("Show", New With {.id = newRecord.ID, .parentId = parentId})
+                    ' The id in this redirect is the requested id, not the blank record's.
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     returnValue = View("Edit", newRecord)
                     Return returnValue
@@ -165,7 +164,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.FamilyForm
                 newRecord = RepositoryInterface.[New]()
                 Me.PrimaryRepository.SecurityValidations.CancelValidation = False
                 If InlineStyleListing = False Then
-                    Return RedirectToAction("Show", New With {.id = newRecord.ID, .parentId = parentId})
+                    Return RedirectToAction("Show", New With {.id = id, .parentId = parentId})
                 Else
                     returnValue = View("Edit", newRecord)
                     Return returnValue
