@@ -236,8 +236,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 End If
 
                 Return View("Header", header)
-            Catch
-                ' Any failure shows an empty header form, not an error page.
+            Catch ex As Exception
+                ' Any failure shows an empty header form with the error message, not an error page.
+                ViewData("ErrorSummary") = ex.Message
                 Return View("Header", New CalWORKsCaseloadReportHeader)
             End Try
         End Function
