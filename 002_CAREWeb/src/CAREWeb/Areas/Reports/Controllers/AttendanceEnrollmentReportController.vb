@@ -84,10 +84,10 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' Create the adjustment factor text to pass to the report.
             Dim adjFactorText As String = ""
-            ' A missing DisplayAdjustmentFactors field converts to 0 and gives "None". A value
-            ' other than 0, 1 or 2 leaves the text empty. Text that is not a whole number from 0
-            ' to 255, including an empty string, throws before the report is built.
-            Select Case Convert.ToByte(form("DisplayAdjustmentFactors"))
+            ' A missing or empty DisplayAdjustmentFactors field converts to 0 and gives "None". A
+            ' value other than 0, 1 or 2 leaves the text empty. Text that is not a whole number
+            ' from 0 to 255 throws before the report is built.
+            Select Case If(String.IsNullOrEmpty(form("DisplayAdjustmentFactors")), CByte(0), Convert.ToByte(form("DisplayAdjustmentFactors")))
 
                 Case 0
                     adjFactorText = "None"
