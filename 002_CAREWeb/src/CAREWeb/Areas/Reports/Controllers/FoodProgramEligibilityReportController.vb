@@ -88,7 +88,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Dim AdditionalParams As New List(Of SqlParameter)
             AdditionalParams.Add(New SqlParameter("AgencySponsorName", DefaultIfEmpty(FixDataType(form("AgencyName_Report"), SqlDbType.VarChar), "")))
 
-            If System.Convert.ToByte(form("ReportFormat")) = 1 Then
+            If If(String.IsNullOrEmpty(form("ReportFormat")), CByte(2), System.Convert.ToByte(form("ReportFormat"))) = 1 Then
                 Report = New FoodProgramEligibilityReport()
             Else
                 Report = New FoodProgramEligibilityReport_Extended()
