@@ -35,6 +35,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 CareDataRepository.CheckSecurityRightsReport()
             Catch formEx As ModelValidationException
                 ProcessValidationErrors(formEx, CareDataRepository)
+                DisplayNotice(formEx.Message)
+                Return View("Error")
             End Try
 
             ViewData("UserID") = CareDataRepository.UserID
