@@ -46,6 +46,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 CAREDataRepository.CheckSecurityRightsReport()
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, CAREDataRepository)
+                DisplayNotice(ex.Message)
+                Return View("Error")
             End Try
 
             ViewData("FamilyID") = id
