@@ -117,16 +117,18 @@ Public Class IndependentContractorReportController
             ' Transform contents of report into appropriate format
             For Each r As DataRow In report.Tables(0).Rows
                 ' Each row becomes one line holding every column in table order, upper-cased and
-                ' joined by commas without quoting.
+                ' joined by commas; a value holding a comma, quote or line break is quoted.
                 Dim line As String = ""
 
                 For Each c As DataColumn In report.Tables(0).Columns
-                    If line <> "" Then
+                    If c.Ordinal > 0 Then
                         line &= ","
                     End If
 
                     ' DBNull converts to an empty string, so NULL columns give empty text.
-                    line &= r(c.ColumnName).ToString.ToUpper
+                    Dim value As String = r(c.ColumnName).ToString.ToUpper
+                    If value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then value = """" & value.Replace("""", """""") & """"
+                    line &= value
                 Next
                 outputList.Add(line)
             Next
