@@ -127,7 +127,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         For Each column As DataColumn In ds.Tables(0).Columns
                             ' Columns are joined by commas. Each header name also carries a tab
                             ' and a trailing comma.
-                            If sb <> "" Then sb = sb & ","
+                            If column.Ordinal > 0 Then sb = sb & ","
                             Dim i As Integer = column.Ordinal
                             hd = hd & String.Format("{0}{1}", column.ColumnName.ToString(), vbTab) & ","
 
