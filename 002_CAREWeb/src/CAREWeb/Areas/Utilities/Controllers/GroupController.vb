@@ -55,6 +55,9 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
 
 
             Dim currentgroup = (From g In CAREDataRepository.Entities.Groups Where (g.ID = GroupID)).FirstOrDefault
+            If currentgroup Is Nothing Then
+                Return HttpNotFound()
+            End If
             'bind Name property
             currentgroup.Name = form("Name")
 
