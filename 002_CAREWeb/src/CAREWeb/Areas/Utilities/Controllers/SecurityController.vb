@@ -90,8 +90,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
             Dim allDivisions As New List(Of CAREData.Division) (From d In CAREDataRepository.Entities.Divisions Select d)
             Dim allGroups As New List(Of CAREData.Group) (From d In CAREDataRepository.Entities.Groups Select d)
             Dim ASPUser As MembershipUser = Membership.GetUser(userRecord.Logon)
-            Dim password As String = ASPUser.GetPassword()
-            ViewData("ASPPassword") = password
+            ViewData("ASPPassword") = String.Empty
             ViewData("Divisions") = New SelectList(allDivisions, "ID", "Name", "")
             ViewData("Groups") = New SelectList(allGroups, "ID", "Name", "")
 
