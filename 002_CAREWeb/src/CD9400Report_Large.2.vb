@@ -27,7 +27,7 @@ Partial Public Class CD9400Report_Large
         Me.txtCount.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
         Me.txtCount.SummaryGroup = "GroupDesignationHeader"
         Me.txtCount.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.txtCount.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.txtCount.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         CType(Me.txtCount, GrapeCity.ActiveReports.SectionReportModel.ARControl).Tag = ""
         Me.txtCount.Text = "=1"
         CType(Me.txtCount, GrapeCity.ActiveReports.SectionReportModel.ARControl).Top = 0!
