@@ -168,6 +168,11 @@ Partial Public Class CertificateFamilyReport_Default_Windows
             chkPaidByAgency.Visible = False
             lblPaidByParent.Visible = False
             chkPaidByParent.Visible = False
+        Else
+            lblPaidByAgency.Visible = True
+            chkPaidByAgency.Visible = True
+            lblPaidByParent.Visible = True
+            chkPaidByParent.Visible = True
         End If
 
         Dim params As System.Collections.Generic.List(Of System.Data.SqlClient.SqlParameter) = New System.Collections.Generic.List(Of System.Data.SqlClient.SqlParameter)
