@@ -197,7 +197,7 @@ Partial Public Class CertificateReport_Default
 
         ' Variable hours replace the start, stop, daily and weekly times with the single
         ' variable-hours text.
-        If (Fields("VarHours").Value <> "") Then
+        If (Utilities.DefaultIfEmpty(Fields("VarHours").Value, "") <> "") Then
             txtStartTime.Visible = False
             txtStopTime.Visible = False
             txtDailyHours.Visible = False
@@ -205,10 +205,10 @@ Partial Public Class CertificateReport_Default
             txtvarHours.Visible = True
 
         Else
-            txtStartTime.Visible = True
-            txtStopTime.Visible = True
-            txtDailyHours.Visible = True
-            txtWeeklyHours.Visible = True
+            txtStartTime.Visible = hasScheduleDetailId
+            txtStopTime.Visible = hasScheduleDetailId
+            txtDailyHours.Visible = hasScheduleDetailId
+            txtWeeklyHours.Visible = hasScheduleDetailId
             txtvarHours.Visible = False
         End If
 
