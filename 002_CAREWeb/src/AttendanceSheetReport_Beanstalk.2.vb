@@ -4,8 +4,8 @@ Partial Public Class AttendanceSheetReport_Beanstalk
     Private Sub AttendanceSheetReport_Beanstalk_FetchData(ByVal sender As System.Object, ByVal eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
         Fields("Phone").Value = Utilities.FormatField(Fields("Phone").Value, "PhoneNumber")
-        ' BirthDate must hold a value that converts to a date.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         Fields("CityStateZipFormatted").Value = Utilities.FixCityStateZip(Fields("City").Value, Fields("State").Value, Fields("ZipCode").Value, False)
         Fields("AgencyCityStateZipFormatted").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
 
