@@ -87,9 +87,8 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature
         ' The " Ext. " text is always appended, even when DepartmentExtension is empty.
         Me.Fields("DepartmentPhoneFormatted").Value = Utilities.FormatField(Me.Fields("DepartmentPhone").Value, "PhoneNumber") & " Ext. " & Me.Fields("DepartmentExtension").Value
         Me.Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("City").Value, Me.Fields("State").Value, Me.Fields("ZipCode").Value, False)
-        ' BirthDate must not be DBNull, because CDate cannot convert DBNull and the record would
-        ' fail here.
-        Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("Age").Value = ""
         ' Example: Month "March" and Year "2024" give "March 2024".
         Me.Fields("MonthYear").Value = Me.Fields("Month").Value & " " & Me.Fields("Year").Value
         ' This is the date the sheet is rendered, not a value from the data row, so every record
