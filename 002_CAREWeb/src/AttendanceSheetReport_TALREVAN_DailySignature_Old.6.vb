@@ -90,7 +90,7 @@ Partial Public Class AttendanceSheetReport_TALREVAN_DailySignature_Old
 
         Me.Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("City").Value, Me.Fields("State").Value, Me.Fields("ZipCode").Value, False)
 
-        Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("Age").Value = ""
 
         Me.Fields("MonthYear").Value = Me.Fields("Month").Value & " " & Me.Fields("Year").Value
 
