@@ -73,8 +73,8 @@ Partial Public Class AttendanceSheetReport_TALREVAN_MonthlySignature
         If Me.Fields("ProviderCityStateZip").Value IsNot DBNull.Value Then
             Me.Fields("ProviderAddress").Value += Utilities.DefaultIfEmpty(Environment.NewLine + Me.Fields("ProviderCityStateZip").Value, " ")
         End If
-        ' CDate fails on DBNull, so BirthDate must be present.
-        Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("Age").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("Age").Value = ""
 
         Me.Fields("MonthYear").Value = Me.Fields("Month").Value + " " + Me.Fields("Year").Value
         ' This is the print date, not the sheet's month.
