@@ -72,8 +72,8 @@ Partial Public Class CertificateFamilyReport_Default_Windows
 
         Fields("FamilyName").Value = Utilities.FixName(Fields("ParentFirstName").Value, Fields("ParentLastName").Value, 1)
         Fields("ChildName").Value = Utilities.FixName(Fields("FirstName").Value, Fields("LastName").Value, 1)
-        ' This expects BirthDate to hold a value, because CDate is applied without a null check.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
 
         ' Only the first character of the rate type is kept, so "Full" prints as "F". A null or
         ' empty value becomes "".
