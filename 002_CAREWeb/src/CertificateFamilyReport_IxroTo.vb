@@ -50,9 +50,9 @@ Partial Public Class CertificateFamilyReport_IxroTo
         Fields("WorkPhone").Value = Utilities.FixPhoneFormat(Fields("WorkPhone").Value)
         Fields("ProviderPhoneNumber").Value = Utilities.FixPhoneFormat(Fields("ProviderPhoneNumber").Value)
 
-        ' CDate throws if BirthDate or EffectiveDate is DBNull or not a date. The age is measured
-        ' on EffectiveDate, not on today's date.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value), CDate(Fields("EffectiveDate").Value))
+        ' ChildAge is left blank when BirthDate is null. The age is measured on EffectiveDate, not
+        ' on today's date.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value), CDate(Fields("EffectiveDate").Value)) Else Fields("ChildAge").Value = ""
 
         ' The field may be missing from the data source, and a DBNull value would fail the Byte()
         ' cast, so both are checked first.
