@@ -60,8 +60,8 @@ Partial Public Class CertificateReport_CombinedSchedule
         Fields("FamilyName").Value = Fields("ParentName").Value
 
         Fields("ChildName").Value = Fields("ChildName").Value
-        ' CDate throws on DBNull, so every row needs a BirthDate.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value))
+        ' ChildAge is left blank when BirthDate is null.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         ' Only the first character of RateType is kept. A missing value becomes an empty string.
         Fields("RateType").Value = Left(CStr(Utilities.DefaultIfEmpty(Fields("RateType").Value, "")), 1)
         Fields("ProviderAddress").Value = Fields("ProviderAddress1").Value & " " &
