@@ -67,7 +67,7 @@ Partial Public Class CertificateReport_Default
 
         Fields("FamilyName").Value = Fields("ParentName").Value
         Fields("ChildName").Value = Fields("ChildName").Value
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value))
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value)) Else Fields("ChildAge").Value = ""
         ' Only the first character of the rate type is printed; a missing rate type becomes an
         ' empty string.
         Fields("RateType").Value = Left(CStr(Utilities.DefaultIfEmpty(Fields("RateType").Value, "")), 1)
