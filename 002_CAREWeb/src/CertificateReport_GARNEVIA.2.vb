@@ -58,9 +58,8 @@ Partial Public Class CertificateReport_GARNEVIA
         Fields("HomePhone").Value = Utilities.FixPhoneFormat(Fields("HomePhone").Value)
         Fields("WorkPhone").Value = Utilities.FixPhoneFormat(Fields("WorkPhone").Value)
         Fields("ProviderPhoneNumber").Value = Utilities.FixPhoneFormat(Fields("ProviderPhoneNumber").Value)
-        ' BirthDate and EffectiveDate must both hold dates on every record; CDate throws on
-        ' DBNull.
-        Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value), CDate(Fields("EffectiveDate").Value))
+        ' ChildAge is left blank when BirthDate is null; EffectiveDate must hold a date.
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Fields("BirthDate").Value), CDate(Fields("EffectiveDate").Value)) Else Fields("ChildAge").Value = ""
 
         ' The Image field may be absent, DBNull, or hold too few bytes. Only a byte array longer
         ' than one byte is treated as picture data.
