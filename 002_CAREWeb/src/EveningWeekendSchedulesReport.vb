@@ -14,9 +14,9 @@ Public Class EveningWeekendSchedulesReport
 
         Me.Fields("FamilyName").Value = Me.Fields("PrimaryLastName").Value & ", " & Me.Fields("PrimaryFirstName").Value
         Me.Fields("ChildName").Value = Me.Fields("LastName").Value & ", " & Me.Fields("FirstName").Value
-        ' Age is taken at the @criEffectiveDate parameter, not the run date; a null BirthDate
-        ' makes CDate throw.
-        Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value), System.Convert.ToDateTime(Me.Parameters("@criEffectiveDate").Value.ToString))
+        ' Age is taken at the @criEffectiveDate parameter, not the run date; it is left blank
+        ' when BirthDate is null.
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value), System.Convert.ToDateTime(Me.Parameters("@criEffectiveDate").Value.ToString)) Else Me.Fields("ChildAge").Value = ""
     End Sub
 
     Private Sub EveningWeekendSchedulesReport_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
