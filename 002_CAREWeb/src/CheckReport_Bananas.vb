@@ -97,8 +97,8 @@ Public Class CheckReport_Bananas
             lblCheckTotal.Visible = IIf(txtPageCounter.Value = txtLastpage.Value, True, False)
             txtFinalTotal.Visible = IIf(txtPageCounter.Value = txtLastpage.Value, True, False)
         End If
-        ' Even pages always show the total, overriding the tests above.
-        If Me.PageNumber Mod 2 = 0 Then
+        ' Even pages show the total when the check number differs from the previous one.
+        If (Me.PageNumber Mod 2 = 0) And currentCheckNumberFooter <> Utilities.DefaultIfEmpty(txtCheckNumber.Value, 0) Then
             lblCheckTotal.Visible = True
             txtFinalTotal.Visible = True
         End If
