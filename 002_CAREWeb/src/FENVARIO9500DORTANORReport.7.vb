@@ -19,7 +19,7 @@ Partial Public Class FENVARIO9500DORTANORReport
                 ToddlerYrsCurrentPeriod = txtCurrentPeriod.Value
                 ToddlerYrsFiscal = txtFiscalYear.Value
                 ToddlerYrsTotal = txtTotal.Value
-            Case "001"
+            Case "01"
                 ThreeAnd4YrsPriorPeriod = txtPriorPeriod.Value
                 ThreeAnd4YrsCurrentPeriod = txtCurrentPeriod.Value
                 ThreeAnd4YrsFiscal = txtFiscalYear.Value
