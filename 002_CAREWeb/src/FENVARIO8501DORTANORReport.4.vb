@@ -285,7 +285,7 @@ Partial Public Class FENVARIO8501DORTANORReport
                 ToddlerYrsCurrentPeriod = Me.txtCurrentPeriod.Value
                 ToddlerYrsFiscal = Me.txtFiscalYear.Value
                 ToddlerYrsTotal = Me.txtTotal.Value
-            Case "001"
+            Case "01"
                 ThreeAnd4YrsPriorPeriod = Me.txtPriorPeriod.Value
                 ThreeAnd4YrsCurrentPeriod = Me.txtCurrentPeriod.Value
                 ThreeAnd4YrsFiscal = Me.txtFiscalYear.Value
