@@ -276,7 +276,7 @@ Partial Public Class FENVARIO8501Report
         ToddlerYrsFiscal = txtFiscalYear.Value
         ToddlerYrsTotal = txtTotal.Value
 
-      Case "001"
+      Case "01"
         'Child Care for 3 and 4 Year Olds
         ThreeAnd4YrsPriorPeriod = txtPriorPeriod.Value
         ThreeAnd4YrsCurrentPeriod = txtCurrentPeriod.Value
