@@ -699,7 +699,7 @@ Partial Public Class ChildController
 
         Dim ValidationList As New List(Of ModelValidation.ValidationBase)
         ValidationList.AddRange(Validator.ClientSideValidations)
-        ViewData("ClientSideValidations").AddRange(ValidationList)
+        ViewData("ClientSideValidations") = ValidationList
 
 
         Dim c As Child
@@ -854,7 +854,7 @@ Partial Public Class ChildController
 
         ' These rules are added to the Validator after OnActionExecuting has already pushed its
         ' list, so they reach the page only through this call.
-        ViewData("ClientSideValidations").Addrange(Validator.ClientSideValidations())
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations()
         ViewData("ClientSideValidations").AddRange(ValidationList)
 
         Try
@@ -1137,7 +1137,7 @@ Partial Public Class ChildController
         Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("CriteriaBirthDateTo", "A valid ending Birth Date is required."))
         Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("CriteriaTermDateFrom_Child", "A valid beginning Term Date is required."))
         Validator.Validations.Add(New ModelValidation.Validations.ValidateDate("CriteriaTermDateTo_Child", "A valid ending Term Date is required."))
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations())
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations()
 
 
         Return View("_Search")
