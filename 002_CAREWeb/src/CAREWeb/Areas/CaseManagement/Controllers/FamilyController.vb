@@ -671,7 +671,7 @@ Public Class FamilyController
         Validator.Validations.Add(New ValidateDate("CriteriaTermDateFrom_Family", "A valid beginning Term Date is required."))
         Validator.Validations.Add(New ValidateDate("CriteriaTermDateTo_Family", "A valid ending Term Date is required."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
         Return View("_Search")
     End Function
@@ -680,7 +680,7 @@ Public Class FamilyController
     Function ShowEmployerSearch() As ActionResult
         Validator.Validations.Add(New ValidateNumeric("EmployerID", "Employer ID requires a numeric value."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
         Return View("_SearchEmployer")
     End Function
@@ -1016,7 +1016,7 @@ Public Class FamilyController
         Validator.Validations.Add(New ValidateNotEmptyListItem("EffectiveDate", "You must enter an Effective Date."))
         Validator.Validations.Add(New ValidateDate("EffectiveDate", "A valid Effective Date is required."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
         ViewData("ReportFormat") = CInt(CAREDataRepository.GetSystemOption("NineDataElementsFormat"))
 
         Dim _Family As Family
@@ -1177,7 +1177,7 @@ Public Class FamilyController
     Function Enrollment(ByVal id As Integer?) As ActionResult
         Validator.Validations.Add(New ValidateNotEmptyListItem("EffectiveDate", "You must enter an Effective Date."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
         Dim _Family As Family
         Try
@@ -1264,7 +1264,7 @@ Public Class FamilyController
         Validator.Validations.Add(New ValidateDate("EffectiveDate", "A valid effective date is required."))
         Validator.Validations.Add(New ValidateNotEmpty("EffectiveDate", "You must enter an effective date."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
         ViewData("ReportName") = "FoodProgramApplicationReport"
         ViewData("CalledForm") = "Family"
@@ -1397,7 +1397,7 @@ Public Class FamilyController
         Validator.Validations.Add(New ValidateDateRange("StartDate", "StopDate", "The stop date cannot occur earlier than the start date."))
         Validator.Validations.Add(New ValidatePhone("PhoneNumber", "A valid phone number is required."))
 
-        ViewData("ClientSideValidations").AddRange(Validator.ClientSideValidations)
+        ViewData("ClientSideValidations") = Validator.ClientSideValidations
 
         Dim _Family As Family
         Try
