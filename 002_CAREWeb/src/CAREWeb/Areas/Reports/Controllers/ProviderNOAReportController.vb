@@ -58,6 +58,8 @@ Public Class ProviderNOAReportController
             CAREDataRepository.CheckSecurityRights()
         Catch mex As ModelValidationException
             ProcessValidationErrors(mex, CAREDataRepository)
+            DisplayNotice(mex.Message)
+            Return View("Error")
         End Try
 
         ViewData("ProviderID") = id
