@@ -104,7 +104,7 @@ Partial Public Class CertificateFamilyReport_Default_Spanish
         Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("FirstName").Value, Me.Fields("LastName").Value, 1)
 
         'calculate child age
-        Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value))
+        If Me.Fields("BirthDate").Value IsNot DBNull.Value Then Me.Fields("ChildAge").Value = Utilities.CalculateAge(CDate(Me.Fields("BirthDate").Value)) Else Me.Fields("ChildAge").Value = ""
 
         'fix rate type
         Me.Fields("RateType").Value = Left(CStr(Utilities.DefaultIfEmpty(Me.Fields("RateType").Value, "")), 1)
