@@ -71,7 +71,7 @@ Partial Public Class CertificateFamilyReport_DradaBex
         ' Trim removes the leading space left when the formatted phone is empty but an extension
         ' exists, so " Ext. 12" prints as "Ext. 12".
         Fields("AgencyPhoneExtension").Value = Trim(Phone)
-        Fields("ChildAge").Value = Utilities.CalculateAge(Fields("BirthDate").Value)
+        If Fields("BirthDate").Value IsNot DBNull.Value Then Fields("ChildAge").Value = Utilities.CalculateAge(Fields("BirthDate").Value) Else Fields("ChildAge").Value = ""
 
         ' The memo is added on its own line only when it is not empty. Otherwise the text is just
         ' the fixed sentence.
