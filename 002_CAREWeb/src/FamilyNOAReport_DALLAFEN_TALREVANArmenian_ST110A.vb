@@ -1485,7 +1485,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST110A
         Me.CheckBox6.Top = 5.92075!
         Me.CheckBox6.Width = 0.1666667!
         'CheckBox7
-        Me.CheckBox7.DataField = " CheckStub"
+        Me.CheckBox7.DataField = "CheckStub"
         Me.CheckBox7.Height = 0.1458333!
         Me.CheckBox7.Left = 0.1823611!
         Me.CheckBox7.Name = "CheckBox7"
