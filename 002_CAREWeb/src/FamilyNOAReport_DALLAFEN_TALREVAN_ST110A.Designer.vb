@@ -1758,7 +1758,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST110A
         '
         'CheckBox7
         '
-        Me.CheckBox7.DataField = " CheckStub"
+        Me.CheckBox7.DataField = "CheckStub"
         Me.CheckBox7.Height = 0.1458333!
         Me.CheckBox7.Left = 0.1823611!
         Me.CheckBox7.Name = "CheckBox7"
