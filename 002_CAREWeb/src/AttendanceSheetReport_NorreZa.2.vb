@@ -870,7 +870,7 @@ Partial Public Class AttendanceSheetReport_NorreZa
         '
         'ChildFirstNameHeader
         '
-        Me.ChildFirstNameHeader.DataField = " ChildFirstName"
+        Me.ChildFirstNameHeader.DataField = "ChildFirstName"
         Me.ChildFirstNameHeader.Height = 0.0!
         Me.ChildFirstNameHeader.Name = "ChildFirstNameHeader"
         '
