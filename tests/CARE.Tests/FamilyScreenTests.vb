@@ -641,6 +641,12 @@ Public Class FamilyScreenTests
                            "Hours2", "3", "StartTime2", "13:00", "StopTime2", "16:00", "Friday2", "true")
         Assert.Equal("3.0000,4.0000", Sql("SELECT string_agg(d.""Hours""::text, ',' ORDER BY d.""Hours"") FROM ""tblFamilyServiceNeedScheduleDetail"" d JOIN ""tblFamilyServiceNeedSchedule"" s USING (""FamilyServiceNeedScheduleID"")
                                            WHERE s.""FamilyServiceNeedID"" = " & needID & " AND s.""EffectiveDate"" = '2025-02-01'").ToString())
+        ' A need added with a schedule and no effective date has its schedule from the need's start.
+        Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id.ToString(), "NeedStatusID", status, "Employment", "1", "FamilyMemberID", "1",
+                  "ServiceStartDate", "03/01/2025", "Name", "Later work", "HasSchedule", "1", "EffectiveDate", "", "WeeklyHoursTotal", "8", "RowCount", "1", "Hours1", "8",
+                  "StartTime1", "09:00", "StopTime1", "17:00", "Monday1", "true")
+        Assert.Equal("2025-03-01", Sql("SELECT string_agg(s.""EffectiveDate""::date::text, ',') FROM ""tblFamilyServiceNeedSchedule"" s JOIN ""tblFamilyServiceNeed"" n USING (""FamilyServiceNeedID"")
+                                        WHERE n.""FamilyID"" = " & id & " AND n.""Name"" = 'Later work'").ToString())
     End Sub
 
     ''' <summary>The CARE records export: its form posts to the import/export action, which hands over the file of

@@ -27,6 +27,7 @@ Public Class SetupScreenTests
     <InlineData("BillingCategory")>
     <InlineData("CareTime")>
     <InlineData("CaseNumber")>
+    <InlineData("CertificateReportType")>
     <InlineData("CertificateText")>
     <InlineData("ChildStatus")>
     <InlineData("ComplianceTask")>
