@@ -192,10 +192,5 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Return File(fileStream, contentType, fileName)
 
         End Function
-
-        Private Function CsvField(value As String) As String
-            If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
-            Return """" & value.Replace("""", """""") & """"
-        End Function
     End Class
 End Namespace

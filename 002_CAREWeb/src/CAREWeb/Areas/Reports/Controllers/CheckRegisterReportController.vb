@@ -92,11 +92,7 @@ Inherits ReportController
                 If _col.Ordinal > 0 Then
                     _cols += ","
                 End If
-                Dim _val As String = _row(_col.ColumnName).ToString.ToUpper
-                If _val.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
-                    _val = """" & _val.Replace("""", """""") & """"
-                End If
-                _cols += _val
+                _cols += CsvField(_row(_col.ColumnName).ToString.ToUpper)
             Next
             _rows.Add(_cols)
         Next

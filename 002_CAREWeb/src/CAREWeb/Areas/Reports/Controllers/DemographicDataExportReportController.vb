@@ -95,7 +95,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                     ' A column whose name contains "RowID" anywhere has its value left out.
                     If Not column.ColumnName.Contains("RowID") Then
                         ' Values are written through ToString, quoted when they hold a comma, quote or line break.
-                        rowString &= QuoteField(row(column.ColumnName).ToString)
+                        rowString &= CsvField(row(column.ColumnName).ToString)
                         started = True
                     End If
                 Next
@@ -133,13 +133,6 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Return File(System.Text.Encoding.UTF8.GetBytes(strFile), contenttype, downloadname)
 
 
-        End Function
-
-        Private Function QuoteField(value As String) As String
-            If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
-                Return """" & value.Replace("""", """""") & """"
-            End If
-            Return value
         End Function
 
     End Class

@@ -126,9 +126,7 @@ Public Class IndependentContractorReportController
                     End If
 
                     ' DBNull converts to an empty string, so NULL columns give empty text.
-                    Dim value As String = r(c.ColumnName).ToString.ToUpper
-                    If value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then value = """" & value.Replace("""", """""") & """"
-                    line &= value
+                    line &= CsvField(r(c.ColumnName).ToString.ToUpper)
                 Next
                 outputList.Add(line)
             Next

@@ -432,6 +432,12 @@ Namespace CAREWeb.Areas.Reports.Controllers
             Return retDate
         End Function
 
+
+        ''' <summary>A CSV value, quoted (its quotes doubled) when it holds a comma, quote or line break.</summary>
+        Protected Shared Function CsvField(value As String) As String
+            If value.IndexOfAny(New Char() {","c, """"c, ControlChars.Cr, ControlChars.Lf}) < 0 Then Return value
+            Return """" & value.Replace("""", """""") & """"
+        End Function
     End Class
 
 End Namespace

@@ -164,9 +164,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                 For Each column As DataColumn In ds.Tables.Item(0).Columns
                     If column.Ordinal > 0 Then line2 += ","
                     ' Every value is upper-cased. A DBNull value becomes an empty string.
-                    Dim value As String = row.Item(column.ColumnName).ToString.ToUpper
-                    If value.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then value = """" & value.Replace("""", """""") & """"
-                    line2 += value
+                    line2 += CsvField(row.Item(column.ColumnName).ToString.ToUpper)
                 Next
                 lines.Add(line2)
             Next

@@ -168,11 +168,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                     End If
                     ' Values are upper-cased. A null column gives an empty field, because
                     ' DBNull.ToString returns an empty string.
-                    Dim value As String = row(col.ColumnName).ToString.ToUpper()
-                    If value.Contains(",") OrElse value.Contains("""") OrElse value.Contains(vbCr) OrElse value.Contains(vbLf) Then
-                        value = """" & value.Replace("""", """""") & """"
-                    End If
-                    str += value
+                    str += CsvField(row(col.ColumnName).ToString.ToUpper())
                 Next
                 csv.Add(str)
             Next
