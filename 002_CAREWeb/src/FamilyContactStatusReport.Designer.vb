@@ -599,7 +599,7 @@ Partial Class FamilyContactStatusReport
         Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
     "align: center"
-        Me.TextBox2.SummaryGroup = "FamilyIDHeader"
+        Me.TextBox2.SummaryGroup = "GroupByHeader"
         Me.TextBox2.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox2.Tag = ""
         Me.TextBox2.Text = "=Sum([ContactPending])"
@@ -633,7 +633,7 @@ Partial Class FamilyContactStatusReport
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; text-" &
     "align: center"
-        Me.TextBox3.SummaryGroup = "FamilyIDHeader"
+        Me.TextBox3.SummaryGroup = "GroupByHeader"
         Me.TextBox3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox3.Tag = ""
         Me.TextBox3.Text = "=Sum([IntakePending])"
