@@ -49,7 +49,7 @@ Public Class FamilyFeeActivityStatementReport
     ''' family is in credit and the label changes to say so.
     ''' </summary>
     Private Sub FamilyIDFooter_Format1(sender As Object, e As EventArgs) Handles FamilyIDFooter.Format
-        If txtFinalTotalDue.Value = 0 Then
+        If txtFinalTotalDue.Value >= 0 Then
             lblAmountDue.Value = "Total Amount Due:"
         ElseIf txtFinalTotalDue.Value < 0 Then
             lblAmountDue.Value = "Credit Balance:"
