@@ -733,7 +733,7 @@ Partial Class FamilyFeeRegisterReport
         '
         'FamilyHeader
         '
-        Me.FamilyHeader.DataField = "FamilyName"
+        Me.FamilyHeader.DataField = "FamilyID"
         Me.FamilyHeader.Height = 0.0!
         Me.FamilyHeader.Name = "FamilyHeader"
         Me.FamilyHeader.Visible = False
