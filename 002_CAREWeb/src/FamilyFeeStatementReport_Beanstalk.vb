@@ -459,7 +459,7 @@ Imports GrapeCity.ActiveReports
             Me.txtBalance.Style = "background-color: White; color: Black; font-family: Times New Roman; font-weight" & ": normal; text-align: right"
             Me.txtBalance.SummaryGroup = "FamilyIDHeader"
             Me.txtBalance.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-            Me.txtBalance.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+            Me.txtBalance.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
             Me.txtBalance.Tag = ""
             Me.txtBalance.Text = "Balance"
             Me.txtBalance.Top = 0.01041667!
