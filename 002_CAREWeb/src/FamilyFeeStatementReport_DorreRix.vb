@@ -99,6 +99,7 @@ Public Class FamilyFeeStatementReport_DorreRix
             Else
                 txtBalanceDueDate_DorreRix.Value = Me.Parameters("_DueDate").Value
                 txtBalanceDueDate.Visible = False
+                txtBalanceDueDate_DorreRix.Visible = True
                 lblBalanceDueBy.Visible = True
             End If
 
