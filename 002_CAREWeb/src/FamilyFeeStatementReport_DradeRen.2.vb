@@ -69,7 +69,7 @@ Partial Public Class FamilyFeeStatementReport_DradeRen
                     ' keeps the plan amount label and its line.
                     If Utilities.DefaultIfEmpty(Me.txtFinalPriorCharges.Value, 0) < 0 Then
                         Me.txtPPDueDate.Visible = False
-                        Me.lblPPlanDueBy.Visible = False
+                        Me.lblPPDueBySpanish.Visible = False
                     End If
                 Else
                     Me.lblPPAmountSpanish.Visible = False
@@ -96,7 +96,7 @@ Partial Public Class FamilyFeeStatementReport_DradeRen
                 Me.lblPPAmountLine.Visible = True
                 If Utilities.DefaultIfEmpty(Me.txtFinalPriorCharges.Value, 0) < 0 Then
                     Me.txtPPDueDate.Visible = False
-                    Me.lblPPlanDueBy.Visible = False
+                    Me.lblPPDueBySpanish.Visible = False
                 End If
             Else
                 Me.lblPPAmountSpanish.Visible = False
