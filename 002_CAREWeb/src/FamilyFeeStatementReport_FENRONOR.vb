@@ -24,11 +24,11 @@ Partial Public Class FamilyFeeStatementReport_FENRONOR
         Me.Fields.Item("FamilyCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields.Item("FamilyCity").Value, Me.Fields.Item("FamilyState").Value, Me.Fields.Item("FamilyZip").Value, True)
         Me.Fields.Item("AgencyPhone").Value = Utilities.FixPhoneFormat(Me.Fields.Item("AgencyPhone").Value)
 
-        If Utilities.DefaultIfEmpty(Me.txtChildNames.Value, "").ToString() <> "" Then
-            Me.txtChildNames.Value.ToString().ToUpper()
+        If Utilities.DefaultIfEmpty(Me.Fields.Item("ChildNames").Value, "").ToString() <> "" Then
+            Me.Fields.Item("ChildNames").Value = Me.Fields.Item("ChildNames").Value.ToString().ToUpper()
         End If
-        If Utilities.DefaultIfEmpty(Me.txtFamilyName.Value, "").ToString() <> "" Then
-            Me.txtFamilyName.Value.ToString().ToUpper()
+        If Utilities.DefaultIfEmpty(Me.Fields.Item("FamilyName").Value, "").ToString() <> "" Then
+            Me.Fields.Item("FamilyName").Value = Me.Fields.Item("FamilyName").Value.ToString().ToUpper()
         End If
 
     End Sub
