@@ -85,6 +85,8 @@ Public Partial Class FamilyFeeStatementReport_GARLAVIO
             Me.lblTAD.Text = "Current Amount Due"
             Me.txtAmountDue.Value = CDec(Me.txtCurrentCharges.Value)
             Me.txtAmountDueStub.Value = CDec(Me.txtCurrentCharges.Value)
+            Me.TextBox19.Visible = CDec(Me.txtCurrentCharges.Value) > 0
+            Me.Label14.Visible = CDec(Me.txtCurrentCharges.Value) > 0
             Me.lblAmountEnclosed.Visible = False
             Me.lnEnclosed.Visible = False
         End If
