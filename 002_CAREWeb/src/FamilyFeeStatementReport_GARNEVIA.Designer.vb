@@ -422,7 +422,7 @@ Partial Class FamilyFeeStatementReport_GARNEVIA
     ": normal; text-align: right"
         Me.txtBalance.SummaryGroup = "FamilyIDHeader"
         Me.txtBalance.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.txtBalance.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.txtBalance.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtBalance.Tag = ""
         Me.txtBalance.Text = "Balance"
         Me.txtBalance.Top = 0.0!
