@@ -48,7 +48,8 @@ Partial Public Class FamilyFeeStatementReport_GARNEVIA
         Me.Fields("ProviderAddress").Value() = Me.Fields("ProviderAddress1").Value & "   " & Me.Fields("ProviderAddress2").Value
         Me.Fields("ProviderCityStateZip").Value() = Utilities.FixCityStateZip(Me.Fields("ProviderCity").Value, Me.Fields("ProviderState").Value, Me.Fields("ProviderZip").Value, True)
         ' Eval and format due date from the "_DueDate" parameter
-        txtBalanceDueDate.Value() = Date.Parse(Utilities.DefaultIfEmpty(Me.Parameters("_DueDate").Value.ToString(), "")).Date.ToString("MM/dd/yyyy")
+        Dim DueDate As String = Utilities.DefaultIfEmpty(Me.Parameters("_DueDate").Value.ToString(), "")
+        txtBalanceDueDate.Value() = If(DueDate = "", Nothing, Date.Parse(DueDate).Date.ToString("MM/dd/yyyy"))
         ' Set remittance instructions from parameter, if populated
         txtComments.Text = Utilities.DefaultIfEmpty(Me.Parameters("RemittanceInstructions").Value.ToString(), "")
         ' Total due = prior - payments + adjustments + current; for example 100 - 40 + 5 + 20 =
