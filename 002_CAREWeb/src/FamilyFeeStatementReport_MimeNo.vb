@@ -28,7 +28,7 @@ Public Partial Class FamilyFeeStatementReport_MimeNo
     Private Sub PaymentPlanFooter_Format(sender As Object, e As EventArgs) Handles PaymentPlanFooter.Format
       If Utilities.DefaultIfEmpty(txtPaymentPlanDate_Footer.Value, "").ToString <> "" Then
             ' The plan note shows only when the plan date is on or after the statement start.
-            If DateTime.Parse(txtStartDate.Value).Date <= DateTime.Parse(txtPaymentPlanDate.Value).Date Then
+            If DateTime.Parse(txtStartDate.Value).Date <= DateTime.Parse(txtPaymentPlanDate_Footer.Value).Date Then
                 PaymentPlanFooter.Visible = True
             Else
                 PaymentPlanFooter.Visible = False
