@@ -36,9 +36,9 @@ Public Class FamilyFeeStatementReport_SelvaVex
         ' the previous family's footer.
         PaymentPlanFooter.Visible = False
         If (DefaultIfEmpty(txtPaymentPlanDate.Value, "").ToString() <> "") Then
-            ' Shown only when the statement starts strictly before the plan date. Date.Parse
+            ' Shown only when the statement starts on or before the plan date. Date.Parse
             ' throws if the start date is empty or unparseable.
-            If (Date.Parse(txtStartDate.Value).Date < Date.Parse(DefaultIfEmpty(txtPaymentPlanDate.Value, Date.Now.Date)).Date _
+            If (Date.Parse(txtStartDate.Value).Date <= Date.Parse(DefaultIfEmpty(txtPaymentPlanDate.Value, Date.Now.Date)).Date _
                 AndAlso txtCharges_PPlan.Value IsNot DBNull.Value) Then
                 PaymentPlanFooter.Visible = True
                 lblPPlan.Visible = True
