@@ -26,8 +26,8 @@ Public Class FamilyFeeStatementReport_TaldaNix
 
         Me.Fields.Item("AgencyPhone").Value = FixPhoneFormat(Me.Fields.Item("AgencyPhone").Value)
 
-        If DefaultIfEmpty(txtChildNames.Value, "").ToString <> "" Then txtChildNames.Value.ToString.ToUpper()
-        If DefaultIfEmpty(txtFamilyName.Value, "").ToString <> "" Then txtFamilyName.Value.ToString.ToUpper()
+        If DefaultIfEmpty(Me.Fields.Item("ChildNames").Value, "").ToString <> "" Then Me.Fields.Item("ChildNames").Value = Me.Fields.Item("ChildNames").Value.ToString.ToUpper()
+        If DefaultIfEmpty(Me.Fields.Item("FamilyName").Value, "").ToString <> "" Then Me.Fields.Item("FamilyName").Value = Me.Fields.Item("FamilyName").Value.ToString.ToUpper()
 
 
     End Sub
