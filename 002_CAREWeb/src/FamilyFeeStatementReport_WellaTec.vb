@@ -53,7 +53,7 @@ Public Class FamilyFeeStatementReport_WellaTec
         End If
         Fields("DueDate").Value = Parameters("_DueDate").Value
         Fields("AgencyCityStZip").Value = Fields("AgencyCityStZip").Value
-        If imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
+        If LogoImage.Image Is Nothing AndAlso imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
             Dim ms As MemoryStream = New MemoryStream(imageByte)
             Dim logo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
             LogoImage.Image = logo
