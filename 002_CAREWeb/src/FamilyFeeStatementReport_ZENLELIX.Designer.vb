@@ -460,7 +460,7 @@ Partial Class FamilyFeeStatementReport_ZENLELIX
         'FamilyIDHeader
         '
         Me.FamilyIDHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label22, Me.Label23, Me.Label25, Me.Label26, Me.Label27, Me.Label28, Me.txtProgram, Me.Label30, Me.txtFamilyName, Me.txtFamilyAddress, Me.txtFamilyCityStZip, Me.txtFamilyID, Me.Label35, Me.txtSpecialistName, Me.Label37, Me.txtAgencyName, Me.txtAgencyAddress, Me.txtAgencyCityStZip, Me.txtAgencyPhone, Me.Label43, Me.txtPaymentPlanDate, Me.Line45})
-        Me.FamilyIDHeader.DataField = "FamilyName"
+        Me.FamilyIDHeader.DataField = "FamilyID"
         Me.FamilyIDHeader.Height = 1.8125!
         Me.FamilyIDHeader.Name = "FamilyIDHeader"
         '
