@@ -44,7 +44,7 @@ Public Class FamilyFeeStatementReport_ZENLELIX
             Label8.Visible = True
         End If
 
-        If DefaultIfEmpty(txtPaymentPlanDate.Value.ToString(), "") = "" Then
+        If DefaultIfEmpty(txtPaymentPlanDate.Value, "").ToString() = "" Then
             lblPPAmount.Visible = False
             lblPPAmountLine.Visible = False
             txtPPDueDate.Visible = False
@@ -67,7 +67,7 @@ Public Class FamilyFeeStatementReport_ZENLELIX
                     Label4.Visible = True
                 Else
                     txtPPDueDate.Visible = False
-                    Label4.Visible = True
+                    Label4.Visible = False
                 End If
             End If
         End If
