@@ -45,7 +45,7 @@ Partial Public Class FamilyIntakeReport
     ''' </summary>
     Private Sub FamilyIntakeReport_FetchData(sender As Object, eArgs As FetchEventArgs) Handles Me.FetchData
 
-        ' Names are joined as "First Last" with one space between; an empty first name still
+        ' Parent and specialist names are joined as "First Last" with one space between; an empty first name still
         ' leaves a leading space, e.g. " Smith".
         Me.Fields("PrimaryParentName").Value = Me.Fields("PrimaryFirstName").Value & " " & Me.Fields("PrimaryLastName").Value
         Me.Fields("SecondaryParentName").Value = Me.Fields("SecondaryFirstName").Value & " " & Me.Fields("SecondaryLastName").Value
@@ -53,7 +53,7 @@ Partial Public Class FamilyIntakeReport
         Me.Fields("ChildSectionLbl").Value = "Section " & Me.Fields("SectionNumber").Value & ": Child & Contracted Information"
         ' Example: ChildNumber 2 gives "2. Child's Name (Last, First):".
         Me.Fields("ChildNameLbl").Value = Me.Fields("ChildNumber").Value & ". Child's Name (Last, First):"
-        Me.Fields("ChildName").Value = Me.Fields("ChildFirstName").Value & " " & Me.Fields("ChildLastName").Value
+        Me.Fields("ChildName").Value = Me.Fields("ChildLastName").Value & ", " & Me.Fields("ChildFirstName").Value
         Me.Fields("SpecialistName").Value = Me.Fields("SpecialistFirstName").Value & " " & Me.Fields("SpecialistLastName").Value
 
     End Sub
