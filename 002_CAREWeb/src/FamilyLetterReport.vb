@@ -29,8 +29,8 @@ Public Class FamilyLetterReport
       Me.Fields("FamilyName").Value = Me.Fields("PrimaryFirstName").Value & " " & Me.Fields("PrimaryLastName").Value
       Me.Fields("SpecialistName").Value = Me.Fields("FirstName").Value & " " & Me.Fields("LastName").Value
       Me.Fields("Phone").Value = Utilities.FormatField(Me.Fields("Phone").Value, "PhoneNumber")
-      Me.Fields("CurrentDate").Value = Date.Now.ToString("MMMM") & ", " & Date.Now.Day & " " & Date.Now.Year
-      Me.Fields("AgencyAdress").Value = Me.Fields("AgencyAddress1").Value & Me.Fields("AgencyAddress2").Value
+      Me.Fields("CurrentDate").Value = Date.Now.ToString("MMMM") & " " & Date.Now.Day & ", " & Date.Now.Year
+      Me.Fields("AgencyAdress").Value = Me.Fields("AgencyAddress1").Value & If(String.IsNullOrEmpty(Convert.ToString(Me.Fields("AgencyAddress2").Value)), "", ", ") & Me.Fields("AgencyAddress2").Value
       Me.Fields("AgencyCityState").Value = Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Utilities.FormatField(Me.Fields("AgencyZipCode").Value, "ZipCode"), False)
       Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhoneNumber").Value, "PhoneNumber")
       Me.Fields("FamilyPhoneNumber").Value = Utilities.FormatField(Me.Fields("FamilyPhoneNumber").Value, "PhoneNumber")
