@@ -26,6 +26,7 @@ Public Class FamilyNOAReport_Bulk
         ' The hidden bound text boxes and check boxes carry the row's values into this handler.
         ' They are set to Visible = False in the designer, so they never print.
         Dim noaID As Integer = CInt(txtFamilyNOAID.Value)
+        Detail.Visible = True
 
         Dim spanish As Boolean = chkSpanish.Checked
 
@@ -325,6 +326,9 @@ Public Class FamilyNOAReport_Bulk
                         If Not chkDetermination.Checked Then
                             fieldFormatProcedureName = "srptFamilyNOA_RivDALLAFEN"
                             noaReport = New FamilyNOAReport_DALLAFEN_Consortium
+                        Else
+                            Detail.Visible = False
+                            Exit Sub
                         End If
                     Case Enumerations.FamilyNOAReport_DALLAFEN_Format.Standard
                         ' In the Standard DALLAFEN format, Change, Denied, Terminated and
@@ -465,7 +469,7 @@ Public Class FamilyNOAReport_Bulk
 
     Private Sub PageFooter_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageFooter.Format
         'Always show FamilyID in Family Letters for external distributors.
-        If Fields("FamilyNOATypeID").Value = 5 Then
+        If Fields("FamilyNOATypeID").Value = 6 Then
             lblFamilyID.Visible = True
             txtFamilyID.Visible = True
             ' The value is assigned from the field captured in Detail_Format. The bound FamilyID
