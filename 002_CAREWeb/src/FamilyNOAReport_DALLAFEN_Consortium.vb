@@ -13,8 +13,10 @@ Public Class FamilyNOAReport_DALLAFEN_Consortium
 
         'Only show footer when termination is true
         If Me.Fields("Terminated").Value IsNot DBNull.Value Then
-            ' A null Terminated skips this, leaving Footer1 as the previous record set it.
+            ' A null Terminated hides Footer1 in the Else branch below.
             Me.Footer1.Visible = Me.Fields("Terminated").Value
+        Else
+            Me.Footer1.Visible = False
         End If
 
     End Sub
