@@ -76,7 +76,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_Default_ST111
         ' The counter advances once per page footer format, so it counts pages in the order they
         ' are laid out.
         Me.PageNumber += 1
-        Me.lblPageNum.Value = Me.PageNumber
+        Me.lblPageNum.Text = Me.PageNumber.ToString()
 
     End Sub
 
