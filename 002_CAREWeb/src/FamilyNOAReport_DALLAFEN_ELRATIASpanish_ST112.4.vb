@@ -101,8 +101,8 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST112
         ' form for the rest of this record.
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
 
-        Fields("FormattedProviderZipCode1").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode2").Value, ""), "ZipCode")
-        Fields("FormattedProviderZipCode2").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode1").Value, ""), "ZipCode")
+        Fields("FormattedProviderZipCode1").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode1").Value, ""), "ZipCode")
+        Fields("FormattedProviderZipCode2").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode2").Value, ""), "ZipCode")
 
         ' The report parameter @criNOAID is passed to the procedure under the different name
         ' @criFamilyNOAID.
