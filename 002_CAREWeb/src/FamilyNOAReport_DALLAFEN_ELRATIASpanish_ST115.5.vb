@@ -65,6 +65,9 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST115
         Me.Fields("ProviderZipCode2").Value = Utilities.FormatField(Me.Fields("ProviderZipCode2").Value, "ZipCode")
 
         Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
+
+        'Fix AgencyCity, AgencyState, and AgencyZipCode
+        Me.Fields("AgencyCityStateZipFormatted").Value = Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZipCode").Value, False)
     End Sub
 
     ''' <summary>
