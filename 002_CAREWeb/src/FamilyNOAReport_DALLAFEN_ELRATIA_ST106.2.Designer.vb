@@ -1224,7 +1224,7 @@ Partial Class FamilyNOAReport_DALLAFEN_ELRATIA_ST106
         Me.Label0.Style = "background-color: Silver; color: Black; font-family: Times New Roman; font-weight:" &
     " bold; text-align: center"
         Me.Label0.Tag = ""
-        Me.Label0.Text = "Provider's Name"
+        Me.Label0.Text = "Provider Information"
         Me.Label0.Top = 0.006!
         Me.Label0.Width = 4.0!
         '
