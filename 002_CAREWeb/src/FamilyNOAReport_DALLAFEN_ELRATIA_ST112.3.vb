@@ -102,8 +102,8 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST112
         ' AgencyPhone is overwritten in place with its formatted value for the current record.
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
 
-        Fields("FormattedProviderZipCode1").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode2").Value, ""), "ZipCode")
-        Fields("FormattedProviderZipCode2").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode1").Value, ""), "ZipCode")
+        Fields("FormattedProviderZipCode1").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode1").Value, ""), "ZipCode")
+        Fields("FormattedProviderZipCode2").Value = Utilities.FormatField(Utilities.DefaultIfEmpty(Fields("ProviderZipCode2").Value, ""), "ZipCode")
 
         Dim reportParams As New List(Of SqlParameter)
         ' The report parameter @criNOAID is passed to the procedure under the name
@@ -120,7 +120,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST112
 
     End Sub
 
-    Private Sub FamilyNOAReport_DALLAFEN_ELRATIA_ST112_ReportEnd(sender As Object, e As EventArgs) Handles Me.ReportEnd
+    Private Sub FamilyNOAReport_DALLAFEN_ELRATIA_ST112_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         ' A Nothing value converts to False, so the footer stays visible when the parameter is
         ' unset.
