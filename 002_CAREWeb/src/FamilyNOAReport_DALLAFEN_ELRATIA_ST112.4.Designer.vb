@@ -535,7 +535,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST112
         Me.txtHearingCityStateZipCode.Text = "HearingCityStateZipCode"
         Me.txtHearingCityStateZipCode.Top = 1.375!
         Me.txtHearingCityStateZipCode.Width = 3.5!
-        Me.txtLocalLegalAidAddress1.DataField = "LocalLegalAddress2"
+        Me.txtLocalLegalAidAddress1.DataField = "LocalLegalAddress1"
         Me.txtLocalLegalAidAddress1.Height = 0.1666667!
         Me.txtLocalLegalAidAddress1.Left = 4.5!
         Me.txtLocalLegalAidAddress1.Name = "txtLocalLegalAidAddress1"
