@@ -28,15 +28,17 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST106
             Fields("CaseNumberPID").Value = Fields("CaseNumber").Value
         End If
         ' Start and stop are joined only when both are present and non-empty. A start with a null
-        ' stop shows the start alone. In every other case StartStopDates is not assigned here.
-        If Fields("StartDate").Value IsNot DBNull.Value And Fields("StopDate").Value IsNot DBNull.Value And Fields("StartDate").Value IsNot "" And Fields("StopDate").Value IsNot "" Then
+        ' stop shows the start alone. In every other case StartStopDates is cleared here.
+        If Fields("StartDate").Value IsNot DBNull.Value And Fields("StopDate").Value IsNot DBNull.Value And Not "".Equals(Fields("StartDate").Value) And Not "".Equals(Fields("StopDate").Value) Then
             Fields("StartStopDates").Value = Fields("StartDate").Value + "-" + Fields("StopDate").Value
         ElseIf Fields("StartDate").Value IsNot DBNull.Value And Fields("StopDate").Value Is DBNull.Value Then
             Fields("StartStopDates").Value = Fields("StartDate").Value
+        Else
+            Fields("StartStopDates").Value = ""
         End If
         ' The comma and space are attached to the state, so they appear between city and state.
-        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & Utilities.Nz(", " & Fields("ProviderState").Value, "")
-        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & Utilities.Nz(", " & Fields("AgencyState").Value, "")
+        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & If(Utilities.Nz(Fields("ProviderState").Value, "") = "", "", ", " & Fields("ProviderState").Value)
+        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & If(Utilities.Nz(Fields("AgencyState").Value, "") = "", "", ", " & Fields("AgencyState").Value)
         Fields("FormattedAgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
         ' Visibility is set both ways on every record, so hiding the "other" description for one
         ' record does not carry over to the next.
@@ -47,7 +49,19 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST106
         End If
 
     End Sub
+    Private designedRowHeights As Single()
+
     Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
+
+        If designedRowHeights Is Nothing Then
+            designedRowHeights = New Single() {Me.txtChildName.Height, Me.txtBirthDate.Height, Me.txtStartStopDates.Height, Me.txtDayString.Height, Me.txtHoursPaymentType.Height, Me.txtApprovedPaymentRates.Height}
+        End If
+        Me.txtChildName.Height = designedRowHeights(0)
+        Me.txtBirthDate.Height = designedRowHeights(1)
+        Me.txtStartStopDates.Height = designedRowHeights(2)
+        Me.txtDayString.Height = designedRowHeights(3)
+        Me.txtHoursPaymentType.Height = designedRowHeights(4)
+        Me.txtApprovedPaymentRates.Height = designedRowHeights(5)
 
         ' Length is late-bound on the field's Object value, so a DBNull must be excluded before it
         ' is read.
