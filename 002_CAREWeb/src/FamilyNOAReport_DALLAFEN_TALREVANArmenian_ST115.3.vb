@@ -33,10 +33,6 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST115
 
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
 
-    End Sub
-
-    Private Sub FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST115_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
-
         rtbNOAText.Text = Utilities.DefaultIfEmpty(Fields("NOAText").Value, "").ToString()
         rtbNOAText.SelectionStart = 0
         ' Select the whole text so the font set below applies to all of it, not just the insertion
@@ -49,6 +45,10 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST115
         rtbNOAText2.SelectionStart = 0
         rtbNOAText2.SelectionLength = rtbNOAText2.Text.Length
         rtbNOAText2.SelectionFont = New Drawing.Font("Arial", 6)
+
+    End Sub
+
+    Private Sub FamilyNOAReport_DALLAFEN_TALREVANArmenian_ST115_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         ' Hide the closing footer when only the first page is wanted.
         If Parameters("_FirstPageOnly").Value Then
