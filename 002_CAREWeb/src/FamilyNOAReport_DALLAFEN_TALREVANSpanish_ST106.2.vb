@@ -81,15 +81,17 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST106
 
         ' Both dates must be present for the range form. For example, a StartDate of 01/02 and a
         ' StopDate of 03/04 give "01/02-03/04".
-        If Not Me.Fields("StartDate").Value Is System.DBNull.Value And Not Me.Fields("StopDate").Value Is System.DBNull.Value And Not Me.Fields("StartDate").Value Is "" And Not Me.Fields("StopDate").Value Is "" Then
+        If Not Me.Fields("StartDate").Value Is System.DBNull.Value And Not Me.Fields("StopDate").Value Is System.DBNull.Value And Not "".Equals(Me.Fields("StartDate").Value) And Not "".Equals(Me.Fields("StopDate").Value) Then
             Me.Fields("StartStopDates").Value = Me.Fields("StartDate").Value + "-" + Me.Fields("StopDate").Value
-        ElseIf Not Me.Fields("StartDate").Value Is System.DBNull.Value And Me.Fields("StopDate").Value Is System.DBNull.Value Then
+        ElseIf Not Me.Fields("StartDate").Value Is System.DBNull.Value And (Me.Fields("StopDate").Value Is System.DBNull.Value Or "".Equals(Me.Fields("StopDate").Value)) Then
             Me.Fields("StartStopDates").Value = Me.Fields("StartDate").Value
+        Else
+            Me.Fields("StartStopDates").Value = ""
         End If
 
         ' A city and state become "City, ST".
-        Me.Fields("ProviderCityState").Value = Utilities.Nz(Me.Fields("ProviderCity").Value, "") & Utilities.Nz(", " & Me.Fields("ProviderState").Value, "")
-        Me.Fields("AgencyCityState").Value = Utilities.Nz(Me.Fields("AgencyCity").Value, "") & Utilities.Nz(", " & Me.Fields("AgencyState").Value, "")
+        Me.Fields("ProviderCityState").Value = Utilities.Nz(Me.Fields("ProviderCity").Value, "") & If(Convert.ToString(Me.Fields("ProviderState").Value) = "", "", ", " & Me.Fields("ProviderState").Value)
+        Me.Fields("AgencyCityState").Value = Utilities.Nz(Me.Fields("AgencyCity").Value, "") & If(Convert.ToString(Me.Fields("AgencyState").Value) = "", "", ", " & Me.Fields("AgencyState").Value)
 
         ' The phone is formatted into a separate field, so AgencyPhone keeps its unformatted
         ' value.
