@@ -81,8 +81,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST106
         End If
 
         ' With both dates present the result is "start-stop"; with a start and a null stop, only
-        ' the start date is used. Any other combination leaves StartStopDates unassigned in this
-        ' call.
+        ' the start date is used. Any other combination leaves StartStopDates empty.
         If Fields("StartDate").Value IsNot System.DBNull.Value And
            Fields("StopDate").Value IsNot System.DBNull.Value And
            Fields("StartDate").Value IsNot "" And
@@ -93,11 +92,13 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST106
                Fields("StopDate").Value Is System.DBNull.Value Then
 
             Fields("StartStopDates").Value = Fields("StartDate").Value
+        Else
+            Fields("StartStopDates").Value = ""
         End If
 
         ' City and state are joined as "City, State" for both provider and agency.
-        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & Utilities.Nz(", " & Fields("ProviderState").Value, "")
-        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & Utilities.Nz(", " & Fields("AgencyState").Value, "")
+        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & If(Utilities.Nz(Fields("ProviderState").Value, "") = "", "", ", " & Fields("ProviderState").Value)
+        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & If(Utilities.Nz(Fields("AgencyState").Value, "") = "", "", ", " & Fields("AgencyState").Value)
 
         Fields("FormattedAgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
 
@@ -111,7 +112,11 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST106
 
     End Sub
 
+    Private rowHeights As Single()
+
     Private Sub Detail1_Format(ByVal sender As Object, ByVal e As EventArgs) Handles Detail1.Format
+        Dim rowBoxes As GrapeCity.ActiveReports.SectionReportModel.ARControl() = {Me.txtChildName, Me.txtBirthDate, Me.txtStartStopDates, Me.txtDayString, Me.txtHoursPaymentType, Me.txtApprovedPaymentRates}
+        If rowHeights Is Nothing Then rowHeights = Array.ConvertAll(rowBoxes, Function(c As GrapeCity.ActiveReports.SectionReportModel.ARControl) c.Height)
         ' Only fee text longer than 100 characters resizes the row. AndAlso checks for DBNull
         ' first, so length is never read on a null value.
         If Fields("FeesString").Value IsNot DBNull.Value AndAlso Fields("FeesString").Value.length > 100 Then
@@ -127,6 +132,10 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST106
             Me.txtDayString.Height = Me.txtNewHeight.Value
             Me.txtHoursPaymentType.Height = Me.txtNewHeight.Value
             Me.txtApprovedPaymentRates.Height = Me.txtNewHeight.Value
+        Else
+            For i As Integer = 0 To rowBoxes.Length - 1
+                rowBoxes(i).Height = rowHeights(i)
+            Next
         End If
     End Sub
 End Class
