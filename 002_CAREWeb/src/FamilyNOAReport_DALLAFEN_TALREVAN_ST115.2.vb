@@ -28,9 +28,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST115
         Me.Fields("ProviderZipCode3").Value = Utilities.FormatField(Me.Fields("ProviderZipCode3").Value, "ZipCode")
 
         Me.Fields("AgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
-    End Sub
 
-    Private Sub FamilyNOAReport_DALLAFEN_TALREVAN_ST115_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         rtbNOAText.Text = Utilities.DefaultIfEmpty(Fields("NOAText").Value, "").ToString()
         ' The font applies only to the selected range. Selecting from 0 through the full length
         ' after the text is assigned sets 6pt Arial on all of it.
@@ -42,7 +40,9 @@ Partial Public Class FamilyNOAReport_DALLAFEN_TALREVAN_ST115
         rtbNOAText2.SelectionStart = 0
         rtbNOAText2.SelectionLength = rtbNOAText2.Text.Length
         rtbNOAText2.SelectionFont = New Font("Arial", 6)
+    End Sub
 
+    Private Sub FamilyNOAReport_DALLAFEN_TALREVAN_ST115_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         ' An empty parameter value converts to False and keeps the footer. A string that is not a
         ' Boolean throws.
         If CBool(Parameters("_FirstPageOnly").Value) Then
