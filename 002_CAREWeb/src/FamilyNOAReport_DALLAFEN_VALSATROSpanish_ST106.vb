@@ -79,10 +79,12 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST106
 
         ' Both dates must be present to print them as a "start-stop" range. A start date with no
         ' stop date prints the start date alone.
-        If (Me.Fields("StartDate").Value IsNot DBNull.Value) And (Me.Fields("StopDate").Value IsNot DBNull.Value) And (Me.Fields("StartDate").Value IsNot "") And (Me.Fields("StopDate").Value IsNot "") Then
+        If (Me.Fields("StartDate").Value IsNot DBNull.Value) And (Me.Fields("StopDate").Value IsNot DBNull.Value) And (Not "".Equals(Me.Fields("StartDate").Value)) And (Not "".Equals(Me.Fields("StopDate").Value)) Then
             Me.Fields("StartStopDates").Value = Me.Fields("StartDate").Value + "-" + Me.Fields("StopDate").Value
         ElseIf (Me.Fields("StartDate").Value IsNot DBNull.Value) And (Me.Fields("StopDate").Value Is DBNull.Value) Then
             Me.Fields("StartStopDates").Value = Me.Fields("StartDate").Value
+        Else
+            Me.Fields("StartStopDates").Value = ""
         End If
 
         ' Builds "City, State", so "Springfield" and "IL" give "Springfield, IL". The same pattern
