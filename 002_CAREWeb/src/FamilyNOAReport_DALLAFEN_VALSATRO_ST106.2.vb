@@ -52,6 +52,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATRO_ST106
     Private WithEvents Label431 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents txtNOAText3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents Label549 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private originalRowHeights As Single()
 
     ''' <summary>
     ''' These calculated fields must be registered here, before any FetchData call writes to them.
@@ -64,6 +65,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATRO_ST106
         Fields.Add("ProviderCityState")
         Fields.Add("AgencyCityState")
         Fields.Add("FormattedAgencyPhone")
+        originalRowHeights = New Single() {Me.txtChildName.Height, Me.txtBirthDate.Height, Me.txtStartStopDates.Height, Me.txtDayString.Height, Me.txtHoursPaymentType.Height, Me.txtApprovedPaymentRates.Height}
     End Sub
     ''' <summary>
     ''' This runs once per record, so every derived field is rebuilt from that record's raw columns.
@@ -82,15 +84,17 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATRO_ST106
 
         ' Start and stop dates are joined with a hyphen only when both are present and neither is
         ' blank.
-        If (Not Fields("StartDate").Value Is DBNull.Value And Not Fields("StopDate").Value Is DBNull.Value) And (Not Fields("StartDate").Value Is "" And Not Fields("StopDate").Value Is "") Then
+        If (Not Fields("StartDate").Value Is DBNull.Value And Not Fields("StopDate").Value Is DBNull.Value) And (Fields("StartDate").Value.ToString() <> "" And Fields("StopDate").Value.ToString() <> "") Then
             Fields("StartStopDates").Value = Fields("StartDate").Value + "-" + Fields("StopDate").Value
         ElseIf (Not Fields("StartDate").Value Is DBNull.Value And Fields("StopDate").Value Is DBNull.Value) Then
             Fields("StartStopDates").Value = Fields("StartDate").Value
+        Else
+            Fields("StartStopDates").Value = Utilities.Nz(Fields("StartDate").Value, "")
         End If
 
         ' The city comes first, followed by ", " and the state. A null city adds nothing.
-        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & Utilities.Nz(", " & Fields("ProviderState").Value, "")
-        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & Utilities.Nz(", " & Fields("AgencyState").Value, "")
+        Fields("ProviderCityState").Value = Utilities.Nz(Fields("ProviderCity").Value, "") & If(Utilities.Nz(Fields("ProviderState").Value, "") = "", "", ", " & Fields("ProviderState").Value)
+        Fields("AgencyCityState").Value = Utilities.Nz(Fields("AgencyCity").Value, "") & If(Utilities.Nz(Fields("AgencyState").Value, "") = "", "", ", " & Fields("AgencyState").Value)
         Fields("FormattedAgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
 
         'Hide Case 1 Description field if not Change Other
@@ -105,8 +109,14 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATRO_ST106
     End Sub
     Private Sub Detail1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail1.Format
 
-        ' A null fee string is skipped before its length is read. Null or short fee text leaves
-        ' the row heights as they are.
+        ' A null fee string is skipped before its length is read. Null or short fee text keeps
+        ' the row's original heights.
+        Me.txtChildName.Height = originalRowHeights(0)
+        Me.txtBirthDate.Height = originalRowHeights(1)
+        Me.txtStartStopDates.Height = originalRowHeights(2)
+        Me.txtDayString.Height = originalRowHeights(3)
+        Me.txtHoursPaymentType.Height = originalRowHeights(4)
+        Me.txtApprovedPaymentRates.Height = originalRowHeights(5)
         If Not Fields("FeesString").Value Is DBNull.Value Then
             If Fields("FeesString").Value.length > 100 Then
                 ' Each detail cell is scaled to the fee text's length in 100-character steps. For
