@@ -71,7 +71,7 @@ Public Class FamilyNOAReport_FeeProjection
         '
         'TextBox12
         '
-        Me.TextBox12.DataField = "Proj1"
+        Me.TextBox12.DataField = ""
         Me.TextBox12.Height = 0.25!
         Me.TextBox12.Left = 0.09599996!
         Me.TextBox12.Name = "TextBox12"
