@@ -40,6 +40,7 @@ Partial Public Class FamilyNOAReport_ZALDEMEX_Default
         End If
 
         If Me.fields("FamilyFeeType").Value IsNot DBNULL.Value Then
+            Me.lblFamilyFee.Visible = True
             ' Fee type 0 shows both fee lines, 1 shows only full-time, and any other value shows
             ' only part-time.
             If Me.Fields("FamilyFeeType").Value = 0 Then
