@@ -39,6 +39,7 @@ Partial Public Class FamilyNOAReport_ZALDEMEX_DefaultSpanish
         ' other value shows part-time only. A null value hides every fee line, including the
         ' family-fee caption.
         If Fields("FamilyFeeType").Value IsNot DBNull.Value Then
+            lblFamilyFee.Visible = True
             If Fields("FamilyFeeType").Value = 0 Then
                 txtFTFee.Visible = True
                 lblFTFee.Visible = True
