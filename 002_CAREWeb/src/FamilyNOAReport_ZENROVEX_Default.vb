@@ -123,13 +123,15 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default
             Me.Fields("AppealsEmail_ZALDEMEX").Value = ""
         End If
 
+        If Convert.ToString(Me.Fields("HoursText").Value) = "" Then
+            Me.Header.Visible = False
+        Else
+            Me.Header.Visible = True
+        End If
+
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_Default_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
-
-        If Me.Fields("HoursText").Value.ToString = "" Then
-            Me.Header.Visible = False
-        End If
 
         Dim criteria0 As New List(Of System.Data.SqlClient.SqlParameter)()
         criteria0.Add(New System.Data.SqlClient.SqlParameter("@criNOAID", Parameters("@criNOAID").Value))
