@@ -1441,7 +1441,7 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultOriginalSpanish
         '
         'txtPHour
         '
-        Me.txtPHour.DataField = "FeeRateType"
+        Me.txtPHour.DataField = "HourlyFee"
         Me.txtPHour.Height = 0.1666667!
         Me.txtPHour.Left = 2.020833!
         Me.txtPHour.Name = "txtPHour"
