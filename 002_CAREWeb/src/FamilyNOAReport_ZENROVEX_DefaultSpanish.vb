@@ -61,6 +61,11 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish
             GroupHeader7.Visible = True
         End If
 
+        ' An empty hours text hides the hours group.
+        If Convert.ToString(Me.Fields.Item("HoursText").Value) = "" Then
+            GroupHeader3.Visible = False
+        End If
+
         ' A schedule parameter of 1 hides both day boxes, whatever the fee type.
         If Me.Parameters.Item("_FamilyFeeSchedule").Value = 1 Then
             txtPScDay.Visible = False
@@ -154,11 +159,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_DefaultSpanish_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
-        ' An empty hours text hides the hours group.
-        If Me.Fields.Item("HoursText").Value.ToString = "" Then
-            GroupHeader3.Visible = False
-        End If
-
         Dim mySqlParameterList As List(Of SqlClient.SqlParameter) = New List(Of SqlClient.SqlParameter)()
         Dim myDatabaseUtilities As DatabaseUtilities = New DatabaseUtilities
         mySqlParameterList.Add(New SqlParameter("@criNOAID", Me.Parameters.Item("@criNOAID").Value))
