@@ -86,6 +86,8 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish_Termination
         ' Given takes precedence over mail, and the single GiveDate value fills only one of the
         ' two date boxes. If no delivery flag is set, both boxes stay empty. Mailed and
         ' CertifiedMail must not be DBNull, because CBool throws on DBNull.
+        GivenDate.Text = ""
+        MailedDate.Text = ""
         If Fields("Given").Value Then
             GivenDate.Text = Fields("GiveDate").Value
         ElseIf CBool(Fields("Mailed").Value) Or CBool(Fields("CertifiedMail").Value) Then
