@@ -93,6 +93,13 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindow
         Me.Fields("NOAText").Value = vbCrLf & Me.Fields("NOAText").Value
         Me.Fields("ActionJustification").Value = vbCrLf & Me.Fields("ActionJustification").Value
 
+        ' Hides the hours footer when there is no hours text.
+        If Me.Fields("HoursText").Value.ToString() = "" Then
+            GroupFooter4_25.Visible = False
+        Else
+            GroupFooter4_25.Visible = True
+        End If
+
         'Hide other distribution description if mailed or given
         If Me.Fields("Mailed").Value = True Or Me.Fields("Given").Value = True Or Me.Fields("CertifiedMail").Value = True Then
             txtOtherDistributionDesc.Visible = False
@@ -107,9 +114,10 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindow
             Footer5_25.Visible = True
         End If
 
-        ' Schedule 1 hides both rate boxes whatever the fee type is. This block and the fee-type
-        ' checks below only ever set Visible to False, so a box hidden for one record stays hidden
-        ' for later records.
+        ' Schedule 1 hides both rate boxes whatever the fee type is. Both boxes are shown again
+        ' first, so a box hidden for one record does not stay hidden for later records.
+        txtPTRate.Visible = True
+        txtFTRate.Visible = True
         If Me.Parameters("_FamilyFeeSchedule").Value = 1 Then
             txtPTRate.Visible = False
             txtFTRate.Visible = False
@@ -132,9 +140,10 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindow
         If (Me.Fields("Image").Value IsNot DBNull.Value) Then
             ' The data-URI prefix is removed before decoding. A value without that prefix is
             ' decoded as it is. Text that is not valid Base64 throws a FormatException. Only
-            ' DBNull skips the decode, and in that case Signature keeps whatever value it already
-            ' had.
+            ' DBNull skips the decode, and in that case Signature is cleared.
             Me.Fields("Signature").Value = Convert.FromBase64String(Me.Fields("Image").Value.ToString().Replace("data:image/png;base64,", ""))
+        Else
+            Me.Fields("Signature").Value = Nothing
         End If
 
 
@@ -176,11 +185,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindow
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_DefaultWindow_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-
-        ' Hides the hours footer when there is no hours text.
-        If Me.Fields("HoursText").Value.ToString() = "" Then
-            GroupFooter4_25.Visible = False
-        End If
 
         Dim zenrovexCommandParams As New List(Of SqlClient.SqlParameter)
         ' This one NOA id parameter list is passed to every procedure call below.
