@@ -20,6 +20,10 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindowSpanish
 
         lblHourly.Text = Utilities.DefaultIfEmpty(Fields("FeeRateTypeSpanish").Value, "")
 
+        If Utilities.DefaultIfEmpty(Fields("HoursText").Value, "").ToString = "" Then
+            GroupHeader4_25.Visible = False
+        End If
+
         ' Text200 shows only when none of the three delivery methods is marked.
         If Fields("Mailed").Value = True Or Fields("Given").Value = True Or Fields("CertifiedMail").Value = True Then
             Text200.Visible = False
@@ -105,10 +109,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindowSpanish
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_DefaultWindowSpanish_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
-        If Utilities.DefaultIfEmpty(Fields("HoursText").Value, "").ToString = "" Then
-            GroupHeader4_25.Visible = False
-        End If
-
         Dim parameterList As List(Of SqlClient.SqlParameter) = New List(Of SqlClient.SqlParameter)
         ' The same parameter list is passed to both stored procedures, so both are keyed only by
         ' the NOA id.
