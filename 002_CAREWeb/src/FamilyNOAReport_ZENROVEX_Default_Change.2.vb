@@ -106,6 +106,8 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default_Change
 
         ' Hand delivery wins over mail. Only one of the two date boxes gets the date, and both
         ' take it from GiveDate. Neither is set when the notice was neither given nor mailed.
+        GivenDate.Text = ""
+        MailedDate.Text = ""
         If Fields("Given").Value Then
             GivenDate.Text = Fields("GiveDate").Value
         ElseIf CBool(Fields("Mailed").Value) Or CBool(Fields("CertifiedMail").Value) Then
