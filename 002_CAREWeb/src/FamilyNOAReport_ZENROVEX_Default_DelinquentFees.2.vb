@@ -73,6 +73,8 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default_DelinquentFees
 
         ' Both dates come from the one GiveDate column. Given is tested first, so at most one of
         ' the two date boxes is filled. Neither is filled when the date is null.
+        GivenDate.Text = ""
+        MailedDate.Text = ""
         If CBool(Fields("Given").Value) And Not Fields("GiveDate").Value Is DBNull.Value Then
             GivenDate.Text = CStr(Fields("GiveDate").Value)
         ElseIf (CBool(Fields("Mailed").Value) Or CBool(Fields("CertifiedMail").Value)) And Not Fields("GiveDate").Value Is DBNull.Value Then
