@@ -91,10 +91,12 @@ Partial Public Class FamilyNOAReport_ZENROVEX_Default_Termination
         chckMail.Checked = CBool(Fields("Mailed").Value) Or CBool(Fields("CertifiedMail").Value)
 
         'Set Given Date
+        GivenDate.Text = ""
+        MailedDate.Text = ""
         If Fields("Given").Value Then
             ' Given takes precedence over Mailed or CertifiedMail. The one GiveDate value fills
-            ' only one of the two date boxes. When none of the three flags is set, neither box is
-            ' assigned here.
+            ' only one of the two date boxes. When none of the three flags is set, both boxes
+            ' stay blank.
             GivenDate.Text = CType(Fields("GiveDate").Value, String)
         ElseIf CBool(Fields("Mailed").Value) Or CBool(Fields("CertifiedMail").Value) Then
             ' Certified mail counts as mailed here, matching the condition that ticks chckMail.
