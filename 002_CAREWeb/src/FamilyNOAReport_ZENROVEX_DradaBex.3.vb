@@ -17,14 +17,21 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DradaBex
         ' The "ext. " prefix is added only when an extension exists, so an empty extension prints
         ' nothing at all.
         If Utilities.DefaultIfEmpty(Fields("AgencyExtension").Value, "").ToString() <> "" Then Fields("AgencyExtension").Value = "ext. " & Fields("AgencyExtension").Value
+        ' The later checks overwrite the earlier ones, so GIVEN TO PARENT wins over REGULAR MAIL,
+        ' which wins over CERTIFIED MAIL. If no flag is "X", the designed text remains.
+        If Utilities.DefaultIfEmpty(Fields("CertifiedMail").Value, "").ToString() = "X" Then txtNoticeDistribution.Value = "CERTIFIED MAIL"
+        If Utilities.DefaultIfEmpty(Fields("Mailed").Value, "").ToString() = "X" Then txtNoticeDistribution.Value = "REGULAR MAIL"
+        If Utilities.DefaultIfEmpty(Fields("Given").Value, "").ToString() = "X" Then txtNoticeDistribution.Value = "GIVEN TO PARENT"
+        txtPTFee.Visible = True
+        txtFTFee.Visible = True
         ' Fee schedule 1 hides both fee boxes, whatever the family's fee type is.
         If Parameters("_FamilyFeeSchedule").Value = 1 Then
             txtPTFee.Visible = False
             txtFTFee.Visible = False
         End If
         ' Fee type 1 hides the part-time fee and type 2 hides the full-time fee. A null or any
-        ' other type leaves both boxes as they were. Nothing here makes a box visible again, so a
-        ' box hidden for one row stays hidden for later rows.
+        ' other type leaves both boxes as they were. Both boxes are made visible again at the start
+        ' of each row, so a box hidden for one row does not stay hidden for later rows.
         If Fields("FamilyFeeType").Value IsNot Nothing And Fields("FamilyFeeType").Value IsNot DBNull.Value Then
 
             If Fields("FamilyFeeType").Value = 1 Then txtPTFee.Visible = False
@@ -78,12 +85,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DradaBex
         Else
             txtNoDetailProvider.Visible = True
         End If
-
-        ' The later checks overwrite the earlier ones, so GIVEN TO PARENT wins over REGULAR MAIL,
-        ' which wins over CERTIFIED MAIL. If no flag is "X", the designed text remains.
-        If Fields("CertifiedMail").Value = "X" Then txtNoticeDistribution.Value = "CERTIFIED MAIL"
-        If Fields("Mailed").Value = "X" Then txtNoticeDistribution.Value = "REGULAR MAIL"
-        If Fields("Given").Value = "X" Then txtNoticeDistribution.Value = "GIVEN TO PARENT"
 
         If Parameters("_FirstPageOnly").Value = True Then
 
