@@ -263,10 +263,15 @@ Public Class FamilyNOAReport_ZENROVEX_DradaBex_Need
     Private WithEvents lnB As GrapeCity.ActiveReports.SectionReportModel.Line
 
     ''' <summary>
-    ''' Runs before each detail record is laid out. Nothing here sets Visible back to True, so a
-    ''' heading or divider hidden for one record stays hidden for every later record.
+    ''' Runs before each detail record is laid out. Every heading and divider starts visible for
+    ''' each record, then those its empty statuses call for are hidden.
     ''' </summary>
     Private Sub Detail1_Format(sender As Object, e As EventArgs) Handles Detail1.Format
+        lblParentA.Visible = True
+        lblParentB.Visible = True
+        lblChild.Visible = True
+        lnB.Visible = True
+        lnC.Visible = True
 
         If Utilities.DefaultIfEmpty(Fields("PrimaryNeedStatus").Value, "").ToString = "" Then
             lblParentA.Visible = False
