@@ -53,6 +53,11 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
         ' precedes it in the text box.
         Me.Fields("NOAText").Value = vbCrLf & Me.Fields("NOAText").Value
 
+        ' An empty hours text hides the whole GroupHeader3 section, not just the field.
+        If Convert.ToString(Me.Fields("HoursText").Value) = "" Then
+            Me.GroupHeader3.Visible = False
+        End If
+
         If Me.Fields("OtherDistribution").Value = False Then
             Me.txtOtherDistributionDesc.Visible = False
         Else
@@ -96,11 +101,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVAN
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_TALREVAN_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
-        ' An empty hours text hides the whole GroupHeader3 section, not just the field.
-        If Me.Fields("HoursText").Value.ToString = "" Then
-            Me.GroupHeader3.Visible = False
-        End If
-
         ' Both stored procedures are keyed only by the NOA id, so one parameter list serves both
         ' calls.
         Dim sqlParam As New List(Of SqlClient.SqlParameter)
