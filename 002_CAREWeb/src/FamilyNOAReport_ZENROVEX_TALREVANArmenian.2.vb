@@ -85,14 +85,15 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANArmenian
             lblPTDaily.Visible = False
             lblFTDaily.Visible = False
         End If
-    End Sub
-
-    Private Sub FamilyNOAReport_ZENROVEX_TALREVANArmenian_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         ' An empty HoursText hides the whole GroupHeader3 section.
         If Me.Fields("HoursText").Value.ToString = "" Then
             GroupHeader3.Visible = False
         End If
+    End Sub
+
+    Private Sub FamilyNOAReport_ZENROVEX_TALREVANArmenian_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+
         '*************************************************************************
         'Date: 9/30/2009
         'Reason: Added additional parameters to the sp call Params.
