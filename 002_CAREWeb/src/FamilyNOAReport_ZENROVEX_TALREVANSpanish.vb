@@ -61,9 +61,8 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANSpanish
         Fields.Add("CityStateZip")
     End Sub
     ''' <summary>
-    ''' Fields are not reset between records, and no branch below ever sets txtPScDay, txtPVacDay or
-    ''' the fee labels back to visible. Once hidden for one record, they stay hidden for every later
-    ''' record in the same run.
+    ''' Fields are not reset between records, so txtPScDay, txtPVacDay and the fee labels are set
+    ''' back to visible for each record before the rules below decide which of them to hide.
     ''' </summary>
     Private Sub FamilyNOAReport_ZENROVEX_TALREVANSpanish_FetchData(ByVal sender As Object, ByVal eArgs As FetchEventArgs) Handles Me.FetchData
         ' The zip code is formatted before CityStateZip is built, so the combined line carries the
@@ -73,6 +72,10 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANSpanish
         Fields("CityStateZip").Value = Fields("CityState").Value & " " & Fields("ZipCode").Value
         ' The leading line break starts the notice text on its own line.
         Fields("NOAText").Value = vbCrLf & Fields("NOAText").Value
+        ' An empty HoursText hides the whole hours header instead of printing an empty block.
+        If Convert.ToString(Fields("HoursText").Value) = "" Then
+            Me.Header4_25.Visible = False
+        End If
         If (Fields("OtherDistribution").Value = False) Then
             txtOtherDistributionDesc.Visible = False
         Else
@@ -86,6 +89,12 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANSpanish
         Else
             txtNOADate.Visible = False
         End If
+
+        txtPScDay.Visible = True
+        txtPVacDay.Visible = True
+        lblFamilyFee.Visible = True
+        lblPTDaily.Visible = True
+        lblFTDaily.Visible = True
 
         ' A fee schedule of 1 hides both per-day lines, whatever the record's fee type is.
         If Parameters("_FamilyFeeSchedule").Value = 1 Then
@@ -140,11 +149,6 @@ Partial Public Class FamilyNOAReport_ZENROVEX_TALREVANSpanish
     End Sub
 
     Private Sub FamilyNOAReport_ZENROVEX_TALREVANSpanish_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-        ' An empty HoursText hides the whole hours header instead of printing an empty block.
-        If (Fields("HoursText").Value.ToString() = "") Then
-            Me.Header4_25.Visible = False
-        End If
-
         ' First-page-only mode removes the page break before Header5_5 and hides the two later
         ' headers, so the notice fits on one page.
         If Parameters("_FirstPageOnly").Value Then
