@@ -2,7 +2,7 @@ Partial Public Class FamilyRequestForDocumentationReport
     ''' <summary>
     ''' The labels switched here are placed in GroupFooter1.
     ''' </summary>
-    Private Sub PageFooter1_Format(sender As Object, e As EventArgs) Handles PageFooter1.Format
+    Private Sub PageFooter1_Format(sender As Object, e As EventArgs) Handles GroupFooter1.Format
         ' CBool throws on DBNull, so the Spanish field must hold a value on every record.
         Dim bSpanish As Boolean = CBool(Me.Fields("Spanish").Value)
 
@@ -30,7 +30,7 @@ Partial Public Class FamilyRequestForDocumentationReport
         ' The fax suffix is added only when the field exists and is non-empty, giving ", Fax "
         ' plus the formatted number.
         If Me.Fields("AgencyFaxNumber") IsNot Nothing Then
-            If Me.Fields("AgencyFaxNumber").Value <> "" Then
+            If Me.Fields("AgencyFaxNumber").Value IsNot System.DBNull.Value AndAlso Me.Fields("AgencyFaxNumber").Value <> "" Then
                 sAgencyFax = ", Fax " & Utilities.FormatField(Me.Fields("AgencyFaxNumber").Value, "PhoneNumber")
             End If
         End If
