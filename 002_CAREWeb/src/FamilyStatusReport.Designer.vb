@@ -376,6 +376,7 @@ Inherits GrapeCity.ActiveReports.SectionReport
         '
         Me.FamilyIDHeader.CanGrow = False
         Me.FamilyIDHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.Label5, Me.lblSpecialist, Me.Label7, Me.TextBox1, Me.TextBox2, Me.txtSpecialist})
+        Me.FamilyIDHeader.DataField = "FamilyID"
         Me.FamilyIDHeader.Height = 0.68!
         Me.FamilyIDHeader.KeepTogether = True
         Me.FamilyIDHeader.Name = "FamilyIDHeader"
