@@ -299,7 +299,7 @@ Public Class FamilyTANFReport
         Me.Text15.Name = "Text15"
         Me.Text15.Style = "background-color: White; color: Black; font-family: Times New Roman; font-size: 1" &
     "2pt; font-weight: bold; text-align: left"
-        Me.Text15.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.Text15.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.DCount
         Me.Text15.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
         Me.Text15.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
         Me.Text15.Tag = ""
