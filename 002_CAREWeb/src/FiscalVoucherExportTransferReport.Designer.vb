@@ -936,8 +936,8 @@ Partial Public Class FiscalVoucherExportTransferReport
         Me.txtFamilyFeeSubTotal.OutputFormat = resources.GetString("txtFamilyFeeSubTotal.OutputFormat")
         Me.txtFamilyFeeSubTotal.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right; white-space: nowrap; ddo-char-set: 1"
         Me.txtFamilyFeeSubTotal.SummaryGroup = "ExportTransferTypeHeader"
-        Me.txtFamilyFeeSubTotal.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
-        Me.txtFamilyFeeSubTotal.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.txtFamilyFeeSubTotal.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.None
+        Me.txtFamilyFeeSubTotal.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtFamilyFeeSubTotal.Tag = "ExportTransferType=3"
         Me.txtFamilyFeeSubTotal.Text = "=Sum([FamilyFeeAmount])"
         Me.txtFamilyFeeSubTotal.Top = 0.08333334!
@@ -953,8 +953,8 @@ Partial Public Class FiscalVoucherExportTransferReport
         Me.txtVoucherSubTotal.OutputFormat = resources.GetString("txtVoucherSubTotal.OutputFormat")
         Me.txtVoucherSubTotal.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: right; white-space: nowrap; ddo-char-set: 1"
         Me.txtVoucherSubTotal.SummaryGroup = "ExportTransferTypeHeader"
-        Me.txtVoucherSubTotal.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
-        Me.txtVoucherSubTotal.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.txtVoucherSubTotal.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.None
+        Me.txtVoucherSubTotal.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtVoucherSubTotal.Tag = "ExportTransferType=3"
         Me.txtVoucherSubTotal.Text = "=Sum([VoucherAmount])"
         Me.txtVoucherSubTotal.Top = 0.08333334!
