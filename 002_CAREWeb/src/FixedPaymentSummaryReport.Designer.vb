@@ -410,8 +410,8 @@ Public Class FixedPaymentSummaryReport
         '
         Me.PageSettings.Margins.Bottom = 0.25!
         Me.MasterReport = False
-        Me.PageSettings.Margins.Left = 0.25!
-        Me.PageSettings.Margins.Right = 0.25!
+        Me.PageSettings.Margins.Left = 0.15!
+        Me.PageSettings.Margins.Right = 0.15!
         Me.PageSettings.Margins.Top = 0.25!
         Me.PageSettings.PaperHeight = 11.0!
         Me.PageSettings.PaperWidth = 8.5!
