@@ -61,9 +61,9 @@ Partial Public Class FoodProgramApplicationReport
         Fields("FosterChildEligibilityYes").Value = IIf(Math.Abs(Convert.ToInt32(Fields("HasFosterChild").Value)) = 1, True, False)
         Fields("FosterChildEligibilityNo").Value = IIf(Math.Abs(Convert.ToInt32(Fields("HasFosterChild").Value)) = 1, False, True)
 
-        ' This is True only when all three ID boxes are DBNull. A blank but non-null value still
-        ' counts as an ID.
-        Dim missingIds As Boolean = IsDBNull(txtFDPIRID.Value) And IsDBNull(txtCalWORKsID.Value) And IsDBNull(txtCaseNumber.Value)
+        ' This is True only when the current record's fields behind all three ID boxes are DBNull.
+        ' A blank but non-null value still counts as an ID.
+        Dim missingIds As Boolean = IsDBNull(Fields(txtFDPIRID.DataField).Value) And IsDBNull(Fields(txtCalWORKsID.DataField).Value) And IsDBNull(Fields(txtCaseNumber.DataField).Value)
         Dim categoricallyFree As Boolean = Math.Abs(Convert.ToInt32(IIf(IsDBNull(Fields("WaiveFoodProgramEligibility").Value), 0, Fields("WaiveFoodProgramEligibility").Value))) = 1
         ' With the waiver set, Yes is False and No is True. Without it, Yes is set when any ID is
         ' present and No when none is. Either way the two flags are always opposite.
