@@ -16,6 +16,8 @@ Partial Public Class FoodProgramApplicationReport
         ' counts as present too.
         If Not IsDBNull(txtFDPIRID.Value) Or Not IsDBNull(txtCalWORKsID.Value) Or Not IsDBNull(txtCaseNumber.Value) Then
             txtTotalHouseHoldIncome.Visible = False
+        Else
+            txtTotalHouseHoldIncome.Visible = True
         End If
 
         ' DefaultIfEmpty gets 0 as its fallback. The result converts to Boolean for Visible: 0
