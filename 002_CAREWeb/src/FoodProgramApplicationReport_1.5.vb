@@ -37,11 +37,11 @@ Partial Public Class FoodProgramApplicationReport_1
         'Fields needed for Free/Reduced/Base checkboxes
         'Note: Condition for if no case number is entered affects these checkboxes as well
         If chkSpanish_S.Checked Then
-            ' Read from the bound text boxes of the chosen language. It is true only when all
-            ' three ID boxes are DBNull, so an empty string counts as entered.
-            noCaseNumberEntered = (IsDBNull(txtFDPIRIDSpanish.Value) And IsDBNull(txtCalWORKsIDSpanish.Value) And IsDBNull(txtCaseNumberSpanish.Value))
+            ' Read the fields bound to the text boxes of the chosen language. It is true only when all
+            ' three ID fields are DBNull, so an empty string counts as entered.
+            noCaseNumberEntered = (IsDBNull(Fields(txtFDPIRIDSpanish.DataField).Value) And IsDBNull(Fields(txtCalWORKsIDSpanish.DataField).Value) And IsDBNull(Fields(txtCaseNumberSpanish.DataField).Value))
         Else
-            noCaseNumberEntered = (IsDBNull(txtFDPIRIDEnglish.Value) And IsDBNull(txtCalWORKsIDEnglish.Value) And IsDBNull(txtCaseNumberEnglish.Value))
+            noCaseNumberEntered = (IsDBNull(Fields(txtFDPIRIDEnglish.DataField).Value) And IsDBNull(Fields(txtCalWORKsIDEnglish.DataField).Value) And IsDBNull(Fields(txtCaseNumberEnglish.DataField).Value))
         End If
 
         'Yes/No (0/1) / No Opinion (2) checking 
@@ -201,7 +201,7 @@ Partial Public Class FoodProgramApplicationReport_1
             Next
 
             'Check if any fields are being displayed on the detail section
-            If (Not IsDBNull(txtFDPIRIDEnglish.Value) Or Not IsDBNull(txtCalWORKsIDEnglish.Value) Or Not IsDBNull(txtCaseNumberEnglish.Value)) Then
+            If (Not IsDBNull(txtFDPIRIDEnglish.Value) Or Not IsDBNull(txtCalWORKsIDEnglish.Value) Or Not IsDBNull(txtCaseNumberEnglish.Value)) Or txtAllFosterChild_S.Value = 1 Then
 
                 'If not fields are displaying on detail, set all fields on the detail section to invisible
                 '(except the header fields---detail type and count)
