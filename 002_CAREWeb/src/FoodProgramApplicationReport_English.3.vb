@@ -27,7 +27,7 @@ Partial Public Class FoodProgramApplicationReport_English
         ' True only when all three benefit IDs are null, so any one ID makes CategoricallyFreeYes
         ' true below. The same three-ID test hides the income rows in Detail_Format and the total
         ' in FamilyIDFooter_Format.
-        Dim CategoricFreeBool As Boolean = IsDBNull(txtFDPIRID.Value) And IsDBNull(txtCalWORKsID.Value) And IsDBNull(txtCaseNumber.Value)
+        Dim CategoricFreeBool As Boolean = IsDBNull(Fields(txtFDPIRID.DataField).Value) And IsDBNull(Fields(txtCalWORKsID.DataField).Value) And IsDBNull(Fields(txtCaseNumber.DataField).Value)
         ' A null waiver counts as 0, meaning not waived.
         Dim IgnoreIncomeBool As Boolean = Math.Abs(Convert.ToInt32(IIf(IsDBNull(Fields("WaiveFoodProgramEligibility").Value), 0, Fields("WaiveFoodProgramEligibility").Value))) = 1
         ' A waiver forces the answer to No whatever IDs are present.
@@ -143,6 +143,8 @@ Partial Public Class FoodProgramApplicationReport_English
     Private Sub FamilyIDFooter_Format(sender As Object, e As EventArgs) Handles FamilyIDFooter.Format, FamilyIDFooterEnglish.Format
         If Not IsDBNull(txtFDPIRID.Value) Or Not IsDBNull(txtCalWORKsID.Value) Or Not IsDBNull(txtCaseNumber.Value) Then
             txtTotalHouseHoldIncome.Visible = False
+        Else
+            txtTotalHouseHoldIncome.Visible = True
         End If
         ' These read the Boolean fields set in FetchData, and a null field hides the box.
         txtCategoricallyFreeYes.Visible = Utilities.DefaultIfEmpty(Fields("CategoricallyFreeYes").Value, 0)
