@@ -604,9 +604,9 @@ Partial Class FoodProgramApplicationReport_English
         Me.txtCounterEnglish.Name = "txtCounterEnglish"
         Me.txtCounterEnglish.Style = "color: Black; font-size: 8pt; font-weight: normal; text-align: center"
         Me.txtCounterEnglish.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
-        Me.txtCounterEnglish.SummaryGroup = "DetailTypeHeader"
+        Me.txtCounterEnglish.SummaryGroup = "DetailTypeHeaderEnglish"
         Me.txtCounterEnglish.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.txtCounterEnglish.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.txtCounterEnglish.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtCounterEnglish.Tag = "DetailType_E=2"
         Me.txtCounterEnglish.Text = "=1"
         Me.txtCounterEnglish.Top = 0.041!
