@@ -123,6 +123,8 @@ Partial Public Class FoodProgramApplicationReport_Spanish
     Private Sub FamilyIDFooter_Format(ByVal sender As Object, ByVal e As EventArgs) Handles FamilyIDFooter.Format
         ' This uses the same test as Detail_Format, so totals hide for exactly the families whose
         ' income lines are hidden.
+        txtTotalHouseHoldIncome.Visible = True
+        txtFamilySize.Visible = True
         If Not IsDBNull(txtFDPIRID.Value) Or Not IsDBNull(txtCalWORKsID.Value) Or Not IsDBNull(txtCaseNumber.Value) Or txtAllFosterChild.Value = 1 Then
             txtTotalHouseHoldIncome.Visible = False
             txtFamilySize.Visible = False
@@ -204,9 +206,9 @@ Partial Public Class FoodProgramApplicationReport_Spanish
         ' With the waiver, Free is false. With no waiver and no IDs, Free follows FoodProgramFree.
         ' When an ID is present, Free is true.
         Me.Fields("Free").Value = CBool(IIf(CategoricallyFree, 0, IIf(HasCategoricallyFree, CanShowIncomeEligibility, 1)))
-        ' ReducedPrice ignores the waiver. Example: waived, no IDs and FoodProgramReduced = -1
-        ' gives Free false, ReducedPrice true and Base true.
-        Me.Fields("ReducedPrice").Value = CBool(IIf(HasCategoricallyFree, CanShowIncomeEligibilityReducedValue, 0))
+        ' With the waiver, ReducedPrice is false. With no IDs, ReducedPrice follows
+        ' FoodProgramReduced. When an ID is present, ReducedPrice is false.
+        Me.Fields("ReducedPrice").Value = CBool(IIf(CategoricallyFree, 0, IIf(HasCategoricallyFree, CanShowIncomeEligibilityReducedValue, 0)))
         ' With the waiver, Base is true. With no IDs, Base follows FoodProgramIneligible. When an
         ' ID is present, Base is false.
         Me.Fields("Base").Value = CBool(IIf(CategoricallyFree, 1, IIf(HasCategoricallyFree, CanShowIncomeEligibilityFullReduced, 0)))
