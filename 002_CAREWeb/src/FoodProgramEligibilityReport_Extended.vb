@@ -31,7 +31,7 @@ Public Class FoodProgramEligibilityReport_Extended
         Dim sClass As String
         ' A blank or null class prints only the provider name; otherwise "Oak" and "Room 2" give
         ' "Oak\ Room 2".
-        If IsDBNull(Me.Fields("ClassName").Value) Or Me.Fields("ClassName").Value = "" Then
+        If IsDBNull(Me.Fields("ClassName").Value) OrElse Me.Fields("ClassName").Value = "" Then
             sClass = " "
         Else
             sClass = "\ " & Me.Fields("ClassName").Value
