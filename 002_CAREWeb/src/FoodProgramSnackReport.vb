@@ -10,7 +10,7 @@ Public Class FoodProgramSnackReport
     Private Sub Detail_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles Detail.Format
 
         'Need to adjust the height of the shape boxes so they match the daat that has been added to the report controls
-        If Me.txtChildName.Size.ToSize.ToString <= Me.txtFamilyName.Size.ToSize.ToString Then
+        If Me.txtChildName.Height <= Me.txtFamilyName.Height Then
             For i As Integer = 0 To Me.Detail.Controls.Count - 1
                 Dim ctrl As ARControl = Me.Detail.Controls(i)
                 ' Only Shape controls are resized; the two name text boxes keep their own height.
