@@ -150,7 +150,7 @@ Public Module FormattingHelperExtension
 
             If Trim(ZipNoHypen).Length = 9 Then
                 ' Nine digits always fit in an Integer, since 999999999 is below its maximum.
-                Return String.Format("{0:#####-####}", CType(ZipNoHypen, Integer))
+                Return String.Format("{0:00000-####}", CType(ZipNoHypen, Integer))
             Else
                 ' Other lengths are returned with hyphens and spaces already removed.
                 Return ZipNoHypen
