@@ -43,6 +43,9 @@ Namespace Helpers
             ' When everything fits on one page, the first page is returned whatever PageIndex is.
             ' Otherwise, page 3 of size 10 skips 20 items, and a page past the end is empty.
             If intTotalItemCount <= (Me.PageSize) Then
+                If Me.TotalCount <= Me.PageSize Then
+                    Me.PageIndex = 1
+                End If
                 Me.AddRange(source.Take(Me.PageSize))
             Else
                 Me.AddRange(source.Skip((Me.PageIndex - 1) * Me.PageSize).Take(Me.PageSize))
