@@ -6,9 +6,9 @@ Partial Public Class HourlyChildCountReport_ElmeVik
     Inherits GrapeCity.ActiveReports.SectionReport
 
     ''' <summary>
-    ''' This runs once per record. The difference is absolute, so the direction is lost. For
-    ''' example, 18 children with a maximum of 20 gives 2, and 22 children with a maximum of 20 also
-    ''' gives 2.
+    ''' This runs once per record. The difference keeps its sign, so the direction is kept. For
+    ''' example, 18 children with a maximum of 20 gives 2, and 22 children with a maximum of 20
+    ''' gives -2.
     ''' </summary>
     Private Sub HourlyChildCountReport_ElmeVik_FetchData(sender As Object, eArgs As GrapeCity.ActiveReports.SectionReport.FetchEventArgs) Handles Me.FetchData
 
@@ -24,7 +24,7 @@ Partial Public Class HourlyChildCountReport_ElmeVik
         Next
 
         'This field used in the vertical moving average line chart
-        Fields("EnrollmentDifference").Value = Math.Abs(Fields("ChildCount").Value - Fields("MaximumEnrollment").Value)
+        Fields("EnrollmentDifference").Value = Fields("MaximumEnrollment").Value - Fields("ChildCount").Value
 
     End Sub
 
