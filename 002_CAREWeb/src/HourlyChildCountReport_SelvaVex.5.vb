@@ -25,9 +25,9 @@ Partial Public Class HourlyChildCountReport_SelvaVex
             Dim calcCount As TextBox = TypeIDFooter.Controls(String.Format("tot{0}", i))
             Dim txtMaxEnrolled As TextBox = ClassroomIDFooter.Controls(String.Format("txtMaximumEnrollment{0}", i))
 
-            ' Math.Abs discards direction, so 12 children against a maximum of 10 and 8 against 10
-            ' both print 2.
-            txtDifference.Value = Math.Abs(calcCount.Value - txtMaxEnrolled.Value)
+            ' The difference keeps its sign: 8 children against a maximum of 10 print 2, and 12
+            ' against 10 print -2.
+            txtDifference.Value = txtMaxEnrolled.Value - calcCount.Value
 
         Next i
     End Sub
