@@ -3,7 +3,7 @@ Imports GrapeCity.ActiveReports.Document.Section
 Imports GrapeCity.ActiveReports.SectionReportModel
 
 Public Class HourlyFTRateReport
-    Public Shared tempRMRID As String = ""
+    <System.ThreadStatic()> Public Shared tempRMRID As String = ""
 
     Private Sub HourlyFTRateReport_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
         ' Reset per run so the first row shows its provider.
