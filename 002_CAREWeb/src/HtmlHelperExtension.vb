@@ -187,6 +187,10 @@ Public Module HtmlHelperExtension
             ' The visible text is capped at 1000 characters of the already encoded string.
             If Len(OutputString) > 1000 Then
                 OutputString = OutputString.Substring(0, 1000)
+                Dim cutAt As Integer = Math.Max(OutputString.LastIndexOf("<"c), OutputString.LastIndexOf("&"c))
+                If cutAt > Math.Max(OutputString.LastIndexOf(">"c), OutputString.LastIndexOf(";"c)) Then
+                    OutputString = OutputString.Substring(0, cutAt)
+                End If
             End If
 
             'handle new lines by truncating after 7 of them.
@@ -202,10 +206,9 @@ Public Module HtmlHelperExtension
             End If
 
             'Build a random ID for these links
-            Dim rndGen As New Random
-            ' The ID is a number from 1 to 999. It ties the "More" link to the hidden element
+            ' The ID is unique for each call. It ties the "More" link to the hidden element
             ' holding the full text.
-            Dim RandomID As String = "more_link_" & rndGen.Next(1, 1000)
+            Dim RandomID As String = "more_link_" & Guid.NewGuid().ToString("N")
 
             ' The ellipsis and "More" link are always appended, even when nothing was cut.
             OutputString &= String.Format("... <a href=""#"" id=""{0}"" class=""more_link"">More</a>", RandomID)
