@@ -32,7 +32,7 @@ Public Module ImageLinkHelper
 
         Dim img As New System.Web.Mvc.TagBuilder("img")
         img.MergeAttribute("src", urlHelper.Content(imageUrl))
-        img.MergeAttribute("alt", helper.AttributeEncode(alternateText))
+        img.MergeAttribute("alt", alternateText)
         img.MergeAttributes(New System.Web.Routing.RouteValueDictionary(imageHtmlAttributes))
 
         ' The image is rendered self-closing and is the link's only content.
