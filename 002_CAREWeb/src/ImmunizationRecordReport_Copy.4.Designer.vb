@@ -183,7 +183,7 @@ Partial Class ImmunizationRecordReport_Copy
         Me.Label115.Name = "Label115"
         Me.Label115.Style = "color: Black; font-size: 7pt; font-weight: normal; text-align: left"
         Me.Label115.Tag = ""
-        Me.Label115.Text = "E. Personal Benefits"
+        Me.Label115.Text = "E. Personal Beliefs"
         Me.Label115.Top = 4.291667!
         Me.Label115.Width = 1.791667!
         Me.Label116.Height = 0.1666667!
@@ -677,7 +677,7 @@ Partial Class ImmunizationRecordReport_Copy
         Me.CheckBox26.Left = 5.979!
         Me.CheckBox26.Name = "CheckBox26"
         Me.CheckBox26.Style = "font-size: 5pt; font-weight: bold; ddo-char-set: 1"
-        Me.CheckBox26.Text = "normal"
+        Me.CheckBox26.Text = "abnormal"
         Me.CheckBox26.Top = 5.014!
         Me.CheckBox26.Width = 0.5210001!
         Me.CheckBox17.Height = 0.157!
