@@ -287,7 +287,7 @@ Partial Public Class IncomeCalculationSheetReport
         'PageFooter
         '
         Me.PageFooter.BackColor = System.Drawing.Color.White
-        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label763, Me.Label763, Me.ReportInfo1})
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label763, Me.ReportInfo1})
         Me.PageFooter.Name = "PageFooter"
         '
         'Label763
