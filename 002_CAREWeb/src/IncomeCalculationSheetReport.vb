@@ -79,6 +79,21 @@ Public Class IncomeCalculationSheetReport
                 txtIncomeTotal.Visible = True
                 lblFamilyFeeEffectiveDate.Visible = True
                 txtFamilyFeeEffectiveDate.Visible = True
+                lblFamilyFeeSchedule.Visible = True
+                txtFamilyFeeSchedule.Visible = True
+                lblFamilyFeeType.Visible = True
+                txtFamilyFeeType.Visible = True
+                lblFoodProgram.Visible = False
+                shpFoodProgram.Visible = False
+                lblFoodProgramSize.Visible = False
+                txtFoodProgramSize.Visible = False
+                lblFoodProgramEligibility.Visible = False
+                txtFoodProgramEligibility.Visible = False
+                chkWaiveFoodProgramEligibility.Visible = False
+                lblFoodProgramIncomeTotal.Visible = False
+                txtFoodProgramIncomeTotal.Visible = False
+                lblFoodProgramEffectiveDate.Visible = False
+                txtFoodProgramEffectiveDate.Visible = False
             ' A control keeps the Visible value from the previous group in the same run. This case
             ' therefore hides every family fee control explicitly, including the state median and
             ' fee schedule rows.
@@ -146,6 +161,10 @@ Public Class IncomeCalculationSheetReport
                 txtFoodProgramIncomeTotal.Visible = True
                 lblFoodProgramEffectiveDate.Visible = True
                 txtFoodProgramEffectiveDate.Visible = True
+                lblFamilyFeeSchedule.Visible = True
+                txtFamilyFeeSchedule.Visible = True
+                lblFamilyFeeType.Visible = True
+                txtFamilyFeeType.Visible = True
         End Select
     End Sub
 
