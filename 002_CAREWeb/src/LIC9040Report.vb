@@ -29,7 +29,7 @@ Public Class LIC9040Report
         Fields("CityStateZip").Value = Utilities.FixCityStateZip(Fields("City").Value, Fields("State").Value, Fields("ZipCode").Value, False)
 
         Fields("PrimaryParentName").Value = Fields("PrimaryLastName").Value & "," & Fields("PrimaryFirstName").Value
-        Fields("SecondaryParentName").Value = Fields("SecondaryFirstName").Value & "," & Fields("SecondaryLastName").Value
+        Fields("SecondaryParentName").Value = Fields("SecondaryLastName").Value & "," & Fields("SecondaryFirstName").Value
         Fields("ParentHomePhone").Value = Utilities.FormatField(Fields("PrimaryHomePhone").Value, "PhoneNumber")
         Fields("PhysicianPhoneNumberFormatted").Value = Utilities.FormatField(Fields("PhysicianPhoneNumber").Value, "PhoneNumber")
 
