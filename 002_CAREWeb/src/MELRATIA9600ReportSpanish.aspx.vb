@@ -40,6 +40,12 @@ Partial Public Class MELRATIA9600ReportSpanish
             Fields("RelationshipGuardian").Value = (Fields("RelationshipCode").Value = "03")
             Fields("RelationshipFosterParent").Value = (Fields("RelationshipCode").Value = "04")
             Fields("RelationshipOther").Value = (Fields("RelationshipCode").Value = "05")
+        Else
+            Fields("RelationshipParent").Value = False
+            Fields("RelationshipGrandparent").Value = False
+            Fields("RelationshipGuardian").Value = False
+            Fields("RelationshipFosterParent").Value = False
+            Fields("RelationshipOther").Value = False
         End If
 
         If Not (Fields("SecondaryRelationshipCode").Value Is DBNull.Value) Then
