@@ -143,12 +143,17 @@ Partial Public Class MealChecklistReport
         Dim startDateParam As GrapeCity.ActiveReports.SectionReportModel.Parameter = Me.Parameters("@criStartDate")
         ' Only the start date is copied to the subreport; the stop date is not passed. Its value
         ' is sent as a string, with "" as the fallback.
-        subrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {
-                                  .Key = startDateParam.Key,
-                                  .Type = startDateParam.Type,
-                                  .Value = CStr(Utilities.DefaultIfEmpty(startDateParam.Value, "")),
-                                  .PromptUser = False
-                              })
+        Dim existingStartDateParam As GrapeCity.ActiveReports.SectionReportModel.Parameter = subrpt.Parameters(startDateParam.Key)
+        If existingStartDateParam IsNot Nothing Then
+            existingStartDateParam.Value = CStr(Utilities.DefaultIfEmpty(startDateParam.Value, ""))
+        Else
+            subrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {
+                                      .Key = startDateParam.Key,
+                                      .Type = startDateParam.Type,
+                                      .Value = CStr(Utilities.DefaultIfEmpty(startDateParam.Value, "")),
+                                      .PromptUser = False
+                                  })
+        End If
 
         ' Assigned last, after the data source and parameter are set on subrpt.
         Me.MealChecklistReport_Header.Report = subrpt
