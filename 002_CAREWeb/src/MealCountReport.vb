@@ -105,11 +105,14 @@ Partial Public Class MealCountReport
     End Sub
 
     ''' <summary>
-    ''' Gives every cell in the detail row the height of txtChildStatus so the row's cells line up.
+    ''' Gives every cell in the detail row the height of the tallest cell so the row's cells line up.
     ''' </summary>
     Private Sub Detail_BeforePrint(sender As Object, e As EventArgs) Handles Detail.BeforePrint
-        ' Cells taller than txtChildStatus are cut back to its height.
+        ' Shorter cells are grown to the height of the tallest cell in the row.
         Dim dHeight As Single = txtChildStatus.Height
+        For Each cell As SectionReportModel.TextBox In New SectionReportModel.TextBox() {txtChildName, txtChildID, txtMon_B, txtMon_L, txtMon_S, txtTues_B, txtTues_L, txtTues_S, txtWed_B, txtWed_L, txtWed_S, txtThurs_B, txtThurs_L, txtThurs_S, txtFri_B, txtFri_L, txtFri_S, txtTot_B, txtTot_L, txtTot_S}
+            dHeight = Math.Max(dHeight, cell.Height)
+        Next
         txtChildName.Height = dHeight
         txtChildID.Height = dHeight
         txtChildStatus.Height = dHeight
