@@ -81,9 +81,9 @@ Partial Public Class NonSubsidizedEnrollmentReport
         ' For an agency named "ABC", this produces "...following ABC Drop-in policy." With no
         ' name, two spaces sit before "Drop-in".
         Fields("RequirementForEnrollment").Value = "Drop-in care may be available upon agreement with Site Supervisor and following " & Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & " " & "Drop-in" & " policy."
-        ' The literal pieces are joined with no space, so "checks" and "through" run together in
-        ' the printed text.
-        Fields("OtherFeePaymentInformation").Value = Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & " charges a $25.00 fee for all returned checks.  Our bank automatically sends checks" & "through two times before returning them to " & Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & ". Your account may be subject to two (2) Non-sufficient Fund charges by your bank.  Future payments must be cash or a money order for a period of 6 months.  If NSF occurs a second time, payment must be made with a money" & " order or cash only."
+        ' The literal pieces are joined with a space between "checks" and "through" in the
+        ' printed text.
+        Fields("OtherFeePaymentInformation").Value = Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & " charges a $25.00 fee for all returned checks.  Our bank automatically sends checks " & "through two times before returning them to " & Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & ". Your account may be subject to two (2) Non-sufficient Fund charges by your bank.  Future payments must be cash or a money order for a period of 6 months.  If NSF occurs a second time, payment must be made with a money" & " order or cash only."
         ' All of the policy paragraphs below put the agency name in front. With no name, each one
         ' starts with a space.
         Fields("NoticeOfInterviewInspection").Value = Utilities.DefaultIfEmpty(Fields("AgencyName").Value, "") & " shall make provisions for private interviews with any child(ren), staff member; and for the examination of all records relating to the operation of the facility by the agency."
