@@ -25,7 +25,10 @@ Public Class PaymentInvoice_Voucher_ChildCarePaymentListReport
         If imageByte IsNot Nothing Then
             If imageByte.Length() > 1 Then
                 Dim ImageFromDatabase As Image
-                ImageFromDatabase = Image.FromStream(New MemoryStream(imageByte))
+                Using ms As New MemoryStream(imageByte)
+                    ImageFromDatabase = Image.FromStream(ms)
+                    ImageFromDatabase.Dispose()
+                End Using
             End If
         End If
 
