@@ -45,6 +45,7 @@ Partial Public Class PaymentInvoice_Voucher_ChildCarePaymentStatementReport
             If imageByte.Length > 1 Then
                 Dim newImage As Image
                 newImage = Image.FromStream(New IO.MemoryStream(imageByte))
+                newImage.Dispose()
             End If
         End If
     End Sub
