@@ -63,7 +63,8 @@ Public Class PaymentInvoice_Voucher_MonthlyAmountPaidReport
 
     Private Sub PageFooter_Format(sender As Object, e As EventArgs) Handles PageFooter.Format
         If imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
-            Dim img = Drawing.Image.FromStream(New MemoryStream(imageByte))
+            Using img = Drawing.Image.FromStream(New MemoryStream(imageByte))
+            End Using
         End If
     End Sub
     ''' <summary>
