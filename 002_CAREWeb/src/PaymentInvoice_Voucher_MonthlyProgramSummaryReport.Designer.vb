@@ -449,7 +449,7 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Style = "font-size: 12pt; font-weight: bold; text-align: right"
         Me.TextBox1.SummaryGroup = "VoucherMonthYearHeader"
-        Me.TextBox1.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox1.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox1.Text = "ChildCount"
         Me.TextBox1.Top = 0.062!
@@ -466,7 +466,7 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
         Me.TextBox2.OutputFormat = resources.GetString("TextBox2.OutputFormat")
         Me.TextBox2.Style = "font-size: 12pt; font-weight: bold; text-align: right"
         Me.TextBox2.SummaryGroup = "VoucherMonthYearHeader"
-        Me.TextBox2.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox2.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.TextBox2.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox2.Text = "Total"
         Me.TextBox2.Top = 0.06200012!
@@ -483,7 +483,7 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
         Me.TextBox3.OutputFormat = resources.GetString("TextBox3.OutputFormat")
         Me.TextBox3.Style = "font-size: 12pt; font-weight: bold; text-align: right"
         Me.TextBox3.SummaryGroup = "VoucherMonthYearHeader"
-        Me.TextBox3.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox3.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.TextBox3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox3.Text = "Fees"
         Me.TextBox3.Top = 0.062!
@@ -500,7 +500,7 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
         Me.TextBox4.OutputFormat = resources.GetString("TextBox4.OutputFormat")
         Me.TextBox4.Style = "font-size: 12pt; font-weight: bold; text-align: right"
         Me.TextBox4.SummaryGroup = "VoucherMonthYearHeader"
-        Me.TextBox4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.TextBox4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox4.Text = "Subtotal"
         Me.TextBox4.Top = 0.062!
@@ -526,7 +526,7 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
         Me.TextBox5.Name = "TextBox5"
         Me.TextBox5.Style = "font-size: 12pt; font-weight: bold; text-align: right"
         Me.TextBox5.SummaryGroup = "VoucherMonthYearHeader"
-        Me.TextBox5.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox5.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.TextBox5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox5.Text = "FamilyCount"
         Me.TextBox5.Top = 0.062!
