@@ -25,7 +25,8 @@ Partial Public Class PaymentInvoice_Voucher_MonthlyProgramSummaryReport
     Private Sub PageFooter_Format(sender As Object, e As EventArgs) Handles PageFooter.Format
         ' Runs on every page, reusing bytes loaded once at report start.
         If Not imageByte Is Nothing AndAlso imageByte.Length > 1 Then
-            Dim image As System.Drawing.Image = System.Drawing.Image.FromStream(New MemoryStream(imageByte))
+            Using stream As New MemoryStream(imageByte), image As System.Drawing.Image = System.Drawing.Image.FromStream(stream)
+            End Using
         End If
     End Sub
 
