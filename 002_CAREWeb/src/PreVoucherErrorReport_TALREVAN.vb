@@ -31,6 +31,11 @@ Public Class PreVoucherErrorReport_TALREVAN
                         field.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.None
 
                     End If
+                Else
+                    field.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.None
                 End If
 
             End If
@@ -59,6 +64,11 @@ Public Class PreVoucherErrorReport_TALREVAN
                         field.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.None
 
                     End If
+                Else
+                    field.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.None
+                    field.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.None
                 End If
 
             End If
