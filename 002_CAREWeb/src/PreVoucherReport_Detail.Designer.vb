@@ -750,7 +750,7 @@ Partial Public Class PreVoucherReport_Detail
         Me.txtVoucherTotal.OutputFormat = resources.GetString("txtVoucherTotal.OutputFormat")
         Me.txtVoucherTotal.Style = "color: Black; font-family: Times New Roman; font-weight: normal; text-align: righ" &
     "t"
-        Me.txtVoucherTotal.SummaryGroup = "PayeeHeader"
+        Me.txtVoucherTotal.SummaryGroup = "PayeeIDHeader"
         Me.txtVoucherTotal.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtVoucherTotal.Tag = "Source=CaseNo"
         Me.txtVoucherTotal.Text = "=Sum([Total])"
