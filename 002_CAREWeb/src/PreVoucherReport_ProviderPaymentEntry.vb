@@ -83,7 +83,7 @@ Partial Public Class PreVoucherReport_ProviderPaymentEntry
     ' A page break only comes when the provider stays the same and the child changes. It is also
     ' checked against the last fetched row.
     If Parameters("_ChildrenPageBreak").Value And PrevPvID.Value = CurrPvID And PrevChildID.Value <> CurrChildID Then
-      ChildIDFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.Before
+      ChildIDFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.After
     Else
       ChildIDFooter.NewPage = GrapeCity.ActiveReports.SectionReportModel.NewPage.None
     End If
