@@ -456,6 +456,9 @@ Public Class ProviderGarnishmentReport
     "eportsImport2000.mdb"
         OleDBDataSource1.SQL = "Select * from [qrptProviderGarnishment]"
         Me.DataSource = OleDBDataSource1
+        Me.PageSettings.Margins.Left = 0.5!
+        Me.PageSettings.Margins.Right = 0.5!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
         Me.PageSettings.PaperHeight = 11!
         Me.PageSettings.PaperWidth = 8.5!
         Me.PrintWidth = 10!
