@@ -22,8 +22,8 @@ Public Class ProviderLetterReport
     ' AgencyCityState is a query column rewritten in place, so it is not declared in
     ' DataInitialize.
     Me.Fields("AgencyCityState").Value = Me.Fields("AgencyCityState").Value & ", " & Me.Fields("AgencyZipCode").Value
-    ' Prints the month name, a comma, the day, then the year.
-    Me.Fields("CurrentDate").Value = DateTime.Now.ToString("MMMM") & ", " & DateTime.Now.Day & " " & DateTime.Now.Year
+    ' Prints the month name, the day, a comma, then the year.
+    Me.Fields("CurrentDate").Value = DateTime.Now.ToString("MMMM") & " " & DateTime.Now.Day & ", " & DateTime.Now.Year
     If Me.Fields("Image") IsNot Nothing Then
       If Me.Fields("Image").Value IsNot DBNull.Value And Me.Fields("Image").Value IsNot Nothing Then
         Dim bytesImage As Byte() = DirectCast(Me.Fields("Image").Value, Byte())
