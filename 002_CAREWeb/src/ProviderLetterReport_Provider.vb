@@ -22,6 +22,7 @@ Public Class ProviderLetterReport_Provider
         Me.Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Me.Fields("ProviderCity").Value, Me.Fields("ProviderState").Value, Me.Fields("ProviderZipCode").Value, False)
         Me.Fields("AgencyAddressPhone").Value = Me.Fields("AgencyName").Value & ", " & Me.Fields("AgencyStreetAddress").Value & ", " & Me.Fields("AgencyCityState").Value & ", " & Me.Fields("AgencyZipCode").Value & "   " & Utilities.FixPhoneFormat(Me.Fields("AgencyPhone").Value)
         ' The Image column may be missing, DBNull or Nothing; each case leaves the logo blank.
+        LogoImage.Image = Nothing
         If Not Me.Fields("Image") Is Nothing AndAlso (Not Me.Fields("Image").Value Is DBNull.Value And Not Me.Fields("Image").Value Is Nothing) Then
             Dim imageData As Byte() = Me.Fields("Image").Value
             ' Byte arrays of zero or one byte skip the image decoder and leave the logo empty.
