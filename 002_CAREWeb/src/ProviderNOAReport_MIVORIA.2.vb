@@ -56,7 +56,7 @@ Partial Public Class ProviderNOAReport_MIVORIA
         Me.Fields("PrintDate").Value = Date.Today()
 
         ' The logo is optional. A null image leaves LogoImage empty rather than failing the row.
-        If Not Me.Fields("Image") Is Nothing And Not Me.Fields("Image").Value Is DBNull.Value And Not Me.Fields("Image") Is DBNull.Value Then
+        If Not Me.Fields("Image") Is Nothing AndAlso Not Me.Fields("Image").Value Is DBNull.Value AndAlso Not Me.Fields("Image") Is DBNull.Value Then
 
             Dim bytes As Byte() = DirectCast(Me.Fields("Image").Value, Byte())
 
