@@ -69,7 +69,7 @@ Partial Public Class ProviderNOAReport_Placer
         ' This reads SpecialistPhone and writes a separate field, so the raw value stays as it is.
         Fields("SpecialistPhoneNumber").Value = Utilities.FormatField(Fields("SpecialistPhone").Value, "PhoneNumber")
 
-        If Fields("Image") IsNot Nothing And Fields("Image").Value IsNot DBNull.Value And Fields("Image") IsNot DBNull.Value Then
+        If Fields("Image") IsNot Nothing AndAlso Fields("Image").Value IsNot DBNull.Value AndAlso Fields("Image") IsNot DBNull.Value Then
             Dim b As Byte() = CType(Fields("Image").Value, Byte())
             Dim image As System.Drawing.Image
             ' An array of zero or one byte is skipped, and LogoImage then keeps whatever image it
@@ -87,9 +87,13 @@ Partial Public Class ProviderNOAReport_Placer
         ' The heading label is hidden when the group has no rate type of that kind.
         If Utilities.DefaultIfEmpty(txtRegRateType.Value, "") = "" Then
             Me.lblRegularRates.Visible = False
+        Else
+            Me.lblRegularRates.Visible = Me.txtRegRateType.Visible
         End If
         If Utilities.DefaultIfEmpty(txtVacRateType.Value, "") = "" Then
             Me.lblVacationRates.Visible = False
+        Else
+            Me.lblVacationRates.Visible = Me.txtVacRateType.Visible
         End If
 
 
