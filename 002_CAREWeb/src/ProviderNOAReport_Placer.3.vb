@@ -6,12 +6,6 @@ Partial Public Class ProviderNOAReport_Placer
 
     Private Sub ProviderNOAReport_Placer_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
-        ' If we don't have notes, hide the notes footer
-        If Utilities.DefaultIfEmpty(txtNotes.Value, "") = "" Then
-            ' Notes that are null or empty both count as no notes.
-            GroupFooter3.Visible = False
-        End If
-
         ' Convert.ToByte throws if the parameter is not a number from 0 to 255. Any format other
         ' than 0 or 3 leaves every label and line visible.
         Dim reportFormat As Byte = Convert.ToByte(Parameters("_ProviderNOAReportFormat").Value)
@@ -76,6 +70,12 @@ Partial Public Class ProviderNOAReport_Placer
             GroupFooter1.Visible = False
         End If
 
+    End Sub
+
+    Private Sub GroupFooter3_Format(sender As Object, e As EventArgs) Handles GroupFooter3.Format
+        ' If we don't have notes, hide the notes footer
+        ' Notes that are null or empty both count as no notes.
+        GroupFooter3.Visible = (Utilities.DefaultIfEmpty(txtNotes.Value, "") <> "")
     End Sub
 
 
