@@ -114,15 +114,19 @@ Public Class ProviderNOAReport_Spanish
     End Sub
 
     ''' <summary>
-    ''' Hide a rate prompt when its rate type is empty. Nothing here shows them again, so a label
-    ''' hidden here or in ReportStart stays hidden on later pages.
+    ''' Hide a rate prompt when its rate type is empty. Otherwise it follows its rate type field,
+    ''' so a label hidden in ReportStart stays hidden on later pages.
     ''' </summary>
     Private Sub NOAPageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles NOAPageHeader.Format
         If Utilities.DefaultIfEmpty(txtRegRateType.Value, "") = "" Then
             Me.lblRegularRates.Visible = False
+        Else
+            Me.lblRegularRates.Visible = Me.txtRegRateType.Visible
         End If
         If Utilities.DefaultIfEmpty(txtVacRateType.Value, "") = "" Then
             Me.lblVacationRates.Visible = False
+        Else
+            Me.lblVacationRates.Visible = Me.txtVacRateType.Visible
         End If
     End Sub
 End Class
