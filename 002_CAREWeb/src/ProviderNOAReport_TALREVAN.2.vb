@@ -1,4 +1,5 @@
 Imports System.Drawing
+Imports System.Linq
 
 Partial Public Class ProviderNOAReport_TALREVAN
     Inherits GrapeCity.ActiveReports.SectionReport
@@ -60,6 +61,7 @@ Partial Public Class ProviderNOAReport_TALREVAN
     Private WithEvents FooterAgency6_Location As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents FooterAgency6_Telephone As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents FooterAgency6_Address As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private lastLogoBytes() As Byte
 
     Private Sub PageHeader_Format(sender As Object, e As EventArgs) Handles PageHeader.Format
         ' The fixed-fee headings show only when this hidden box's value is 0. Any other value
@@ -108,7 +110,7 @@ Partial Public Class ProviderNOAReport_TALREVAN
                 Dim iImage As Image
                 ' Empty and one-byte blobs are skipped rather than handed to Image.FromStream,
                 ' which throws on data it cannot decode.
-                If imageAsByte.Length > 1 Then
+                If imageAsByte.Length > 1 AndAlso (lastLogoBytes Is Nothing OrElse Not imageAsByte.SequenceEqual(lastLogoBytes)) Then
                     ' Image.FromStream needs its stream to stay open for as long as the image is
                     ' used. Closing or disposing this stream while LogoImage holds the image would
                     ' break rendering.
@@ -116,6 +118,7 @@ Partial Public Class ProviderNOAReport_TALREVAN
                     ' This runs for each record, so the last record with a usable image sets the
                     ' logo.
                     LogoImage.Image = iImage
+                    lastLogoBytes = imageAsByte
                 End If
             End If
         End If
