@@ -582,7 +582,7 @@ Partial Public Class ProviderNOAReport_Windows_Spanish
     "-weight: bold; text-align: left"
     Me.lblFT.Tag = ""
     Me.lblFT.Text = "TC:"
-    Me.lblFT.Top = 2.794!
+    Me.lblFT.Top = 3.2!
     Me.lblFT.Width = 0.2395833!
     '
     'txtPTRate
