@@ -145,16 +145,21 @@ Partial Public Class ProviderNOAReport_Windows_Spanish
   End Sub
 
   ''' <summary>
-  ''' This handler only hides labels, so anything hidden in ReportStart stays hidden.
+  ''' This handler shows a rate label only while its rate type field is visible, so anything hidden
+  ''' in ReportStart stays hidden.
   ''' </summary>
   Private Sub NOAPageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles NOAPageHeader.Format
     '' Hide the rate labels when no rate type is given
     If (Utilities.DefaultIfEmpty(Me.txtRegRateType.Value, "") = "") Then
       Me.lblRegularRates.Visible = False
+    Else
+      Me.lblRegularRates.Visible = Me.txtRegRateType.Visible
     End If
 
     If (Utilities.DefaultIfEmpty(Me.txtVacRateType.Value, "") = "") Then
       Me.lblVacationRates.Visible = False
+    Else
+      Me.lblVacationRates.Visible = Me.txtVacRateType.Visible
     End If
   End Sub
 
