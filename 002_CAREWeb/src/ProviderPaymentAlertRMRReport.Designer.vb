@@ -212,7 +212,7 @@ Partial Public Class ProviderPaymentAlertRMRReport
         Me.Label1.Name = "Label1"
         Me.Label1.Style = "color: Black; font-family: Times New Roman; font-weight: bold; text-align: left"
         Me.Label1.Tag = "DetachedLabel"
-        Me.Label1.Text = "Start Date"
+        Me.Label1.Text = "Stop Date"
         Me.Label1.Top = 1.0!
         Me.Label1.Width = 0.7916667!
         '
