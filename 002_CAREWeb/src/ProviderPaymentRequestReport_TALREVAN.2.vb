@@ -59,7 +59,7 @@ Partial Public Class ProviderPaymentRequestReport_TALREVAN
         Fields("ProviderPhone").Value = Utilities.FormatField(providerStainerID, "PhoneNumber") & providerExtension
         ' AgencyPhone is built from the department phone and extension fields, not from the split
         ' agency phone above.
-        Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyDepartmentPhone").Value, "PhoneNumber") & ", ext." & Fields("AgencyDepartmentExtension").Value
+        Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyDepartmentPhone").Value, "PhoneNumber") & If(String.IsNullOrEmpty(Convert.ToString(Fields("AgencyDepartmentExtension").Value)), Nothing, ", ext." & Fields("AgencyDepartmentExtension").Value)
         Fields("CaseNumber").Value = Utilities.FormatField(Fields("CaseNumber").Value, "FamilyCaseNumber")
         Fields("AgencyCityStateZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, True)
         Fields("ProviderCityStateZip").Value = Utilities.FixCityStateZip(Fields("ProviderCity").Value, Fields("ProviderState").Value, Fields("ProviderZipCode").Value, True)
