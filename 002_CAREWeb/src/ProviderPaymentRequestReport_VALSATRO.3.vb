@@ -60,7 +60,7 @@ Partial Public Class ProviderPaymentRequestReport_VALSATRO
 
         Fields("ProviderPhone").Value = Utilities.FormatField(pp_phone, "PhoneNumber") + pp_phoneExt
 
-        Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyDepartmentPhone").Value, "PhoneNumber") & ", ext." & Fields("AgencyDepartmentExtension").Value
+        Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyDepartmentPhone").Value, "PhoneNumber") & If(String.IsNullOrEmpty(Convert.ToString(Fields("AgencyDepartmentExtension").Value)), Nothing, ", ext." & Fields("AgencyDepartmentExtension").Value)
 
         Fields("CaseNumber").Value = Utilities.FormatField(Fields("CaseNumber").Value, "FamilyCaseNumber")
 
