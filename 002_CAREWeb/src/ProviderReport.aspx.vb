@@ -4,7 +4,7 @@ Partial Public Class ProviderReport
     Inherits GrapeCity.ActiveReports.SectionReport
 
     Private Sub SortValueFooter_Format(ByVal sender As Object, ByVal e As EventArgs) Handles SortValueFooter.Format
-        Me.txtTotalByProviderType.Value = Me.pCount1.Value + 1
+        Me.txtTotalByProviderType.Value = Me.pCount1.Value
         'Add each group total of unique providers to Grand total
         pCount2 += txtTotalByProviderType.Value
     End Sub
