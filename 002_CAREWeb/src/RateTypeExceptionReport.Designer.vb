@@ -648,6 +648,7 @@ Partial Public Class RateTypeExceptionReport
         'TextBox2
         '
         Me.TextBox2.CanGrow = false
+        Me.TextBox2.DataField = "FamilyID"
         Me.TextBox2.Height = 0.1667!
         Me.TextBox2.Left = 0.6667!
         Me.TextBox2.Name = "TextBox2"
