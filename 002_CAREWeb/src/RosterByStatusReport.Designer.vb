@@ -1155,7 +1155,7 @@ Partial Public Class RosterByStatusReport
         Me.PageSettings.Margins.Left = 0.25!
         Me.PageSettings.Margins.Right = 0.25!
         Me.PageSettings.Margins.Top = 0.25!
-        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Landscape
         Me.PageSettings.PaperHeight = 11.0!
         Me.PageSettings.PaperWidth = 8.5!
         Me.PrintWidth = 10.4583!
