@@ -828,7 +828,7 @@ Public Class RosterReport_EnrollmentListing
         ' For example, if Wednesday wraps to 0.33 and the other boxes stay at 0.1659722, all
         ' eleven boxes become 0.33.
         maxHeight = New Decimal() _
-            {CDec(txtFamilyName.Height), CDec(txtStartDate.Height), CDec(txtStopDate.Height), CDec(txtSunday.Height),
+            {CDec(txtChildName.Height), CDec(txtFamilyName.Height), CDec(txtStartDate.Height), CDec(txtStopDate.Height), CDec(txtSunday.Height),
              CDec(txtMonday.Height), CDec(txtTuesday.Height), CDec(txtWednesday.Height), CDec(txtThursday.Height),
              CDec(txtFriday.Height), CDec(txtSaturday.Height)}.Max()
         txtFamilyName.Height = CSng(maxHeight)
