@@ -189,7 +189,7 @@ Partial Class RosterReport_FENRONOR
         Me.txtCounter.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
         Me.txtCounter.SummaryGroup = "ClassroomIDHeader"
         Me.txtCounter.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.txtCounter.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.txtCounter.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtCounter.Tag = ""
         Me.txtCounter.Text = "=1"
         Me.txtCounter.Top = 0.02083333!
