@@ -10,7 +10,6 @@ Public Class RosterReport_FamilyDirectory
     ''' text boxes bind to these names.
     ''' </summary>
     Private Sub RosterReport_FamilyDirectory_DataInitialize(sender As Object, e As EventArgs) Handles Me.DataInitialize
-        Fields.Add("PrimaryHomePhone")
         Fields.Add("SecondaryHomePhone")
         Fields.Add("PrimaryWorkPhoneExt")
         Fields.Add("SecondaryWorkPhoneExt")
