@@ -1226,7 +1226,7 @@ Public Class SSAMonthlyChildCareReport
         '
         'Text690
         '
-        Me.Text690.DataField = "MaxWeeklyHours"
+        Me.Text690.DataField = ""
         Me.Text690.Height = 0.167!
         Me.Text690.Left = 2.612!
         Me.Text690.Name = "Text690"
@@ -1238,7 +1238,7 @@ Public Class SSAMonthlyChildCareReport
         '
         'TextBox2
         '
-        Me.TextBox2.DataField = "MaxWeeklyHours"
+        Me.TextBox2.DataField = ""
         Me.TextBox2.Height = 0.167!
         Me.TextBox2.Left = 2.612!
         Me.TextBox2.Name = "TextBox2"
