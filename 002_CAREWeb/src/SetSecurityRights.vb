@@ -35,9 +35,10 @@ Public Class SetSecurityRights
                 cntlr.ViewData("SecurityRights") = cntlr.PrimaryRepository.Rights
             End If
         Catch ex As Exception
-            ' A failure is only logged at debug level, and the action still runs without the
-            ' rights entry.
-            Log.Debug(ex.Message)
+            ' A failure is logged as an error and rethrown, so the action does not run without
+            ' the rights entry.
+            Log.Error(ex.Message, ex)
+            Throw
         End Try
 
     End Sub
