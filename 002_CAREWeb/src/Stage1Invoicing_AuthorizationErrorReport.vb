@@ -378,6 +378,7 @@ Public Class Stage1Invoicing_AuthorizationErrorReport
   'ExceptionTypeHeader
   '
   Me.ExceptionTypeHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label2})
+  Me.ExceptionTypeHeader.DataField = "ExceptionType"
   Me.ExceptionTypeHeader.Name = "ExceptionTypeHeader"
   '
   'GroupFooter1
