@@ -51,13 +51,13 @@ Partial Public Module UIDataListHelperExtension
 
                     ' The selection here is fixed at 0, and defaultValue is not used. The same
                     ' holds for every case that passes a literal instead of defaultValue.
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0), htmlOptions)
                 Case Enumerations.CalledFrom.ARTransactionReport
                     drpDownList.Add(0, "Family")
                     drpDownList.Add(1, "Program")
                     drpDownList.Add(2, "Provider")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0), htmlOptions)
                 Case Enumerations.CalledFrom.AttendanceHoursByMonthReport
                     drpDownList.Add(0, "Family/Child/Month")
                     drpDownList.Add(1, "Program/Family/Child/Month")
@@ -68,32 +68,32 @@ Partial Public Module UIDataListHelperExtension
                     ' the keys start at 1), no option is marked selected. A value for name in
                     ' ModelState or ViewData still takes precedence over the selection passed to
                     ' DropDownList.
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.AttendanceSheetReport
                     drpDownList.Add(1, "Provider Name")
                     drpDownList.Add(2, "Specialist")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.AttendanceSheetStatusReport
                     drpDownList.Add(1, "Provider Name")
                     drpDownList.Add(2, "Specialist")
                     drpDownList.Add(3, "Attendance Sheet ID")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.CaseloadReport
                     drpDownList.Add(1, "Specialist")
                     drpDownList.Add(2, "Program")
                     drpDownList.Add(3, "Provider")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1), htmlOptions)
                 Case Enumerations.CalledFrom.CashReceiptEntryForm
                     drpDownList.Add(1, "Family")
                     drpDownList.Add(2, "Program")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 ' These reports share a name-order choice: 0 means last name first and 1 means
                 ' first name first. FoodProgramEligibilityReport below uses 1 and 2 for the
@@ -109,12 +109,12 @@ Partial Public Module UIDataListHelperExtension
                     drpDownList.Add(0, "Last Name, First Name")
                     drpDownList.Add(1, "First Name, Last Name")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
                 Case Enumerations.CalledFrom.CertificateReport
                     drpDownList.Add(1, "Provider")
                     drpDownList.Add(2, "Specialist")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.ChildAbsenceReport
                     drpDownList.Add(1, "Number of Absences")
@@ -122,55 +122,55 @@ Partial Public Module UIDataListHelperExtension
                     drpDownList.Add(3, "Child Name")
                     drpDownList.Add(4, "Specialist")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.ComplianceReport
                     drpDownList.Add(1, "Specialist")
                     drpDownList.Add(2, "Compliance Type")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.EveningWeekendSchedulesReport
                     drpDownList.Add(1, "Family")
                     drpDownList.Add(2, "Specialist")
                     drpDownList.Add(3, "Program")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.FamilyContactStatusReport
                     drpDownList.Add(0, "No Grouping")
                     drpDownList.Add(1, "Specialist")
                     drpDownList.Add(2, "Zip Code")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0), htmlOptions)
 
                 Case Enumerations.CalledFrom.FamilyCountReport
                     drpDownList.Add(1, "City")
                     drpDownList.Add(2, "Zip Code")
                     drpDownList.Add(3, "Child Age")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1), htmlOptions)
 
                 Case Enumerations.CalledFrom.FamilyRecertificationReport
                     drpDownList.Add(1, "Family Name")
                     drpDownList.Add(2, "Certification Stop Date")
                     drpDownList.Add(3, "Provider Name")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
 
                 Case Enumerations.CalledFrom.FoodProgramEligibilityReport
                     drpDownList.Add(1, "First Name, Last Name")
                     drpDownList.Add(2, "Last Name, First Name")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.ProviderCountReport
                     drpDownList.Add(1, "City")
                     drpDownList.Add(2, "Zip Code")
                     drpDownList.Add(3, "Provider Type")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 1), htmlOptions)
 
                 Case Enumerations.CalledFrom.ProviderPaymentHistoryForm
 
@@ -181,42 +181,42 @@ Partial Public Module UIDataListHelperExtension
                     Dim programIdItem As ProviderPaymentQueueSortItem = sortByList.Find(Function(e) e.Name = "Program ID")
                     sortByList.Remove(programIdItem)
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(sortByList, "ID", "Name", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(sortByList, "ID", "Name", defaultValue), htmlOptions)
                 Case Enumerations.CalledFrom.ProviderPaymentHistoryForm_Print
                     drpDownList.Add(0, "Batch ID, Payee Name")
                     drpDownList.Add(1, "Batch ID, Provider APID")
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
                 Case Enumerations.CalledFrom.ProviderPaymentQueueForm
                     ' The queue form shows every sort item the repository returns, with ID as the
                     ' posted value and Name as the text.
                     Dim sortBy As List(Of ProviderPaymentQueueSortItem) = _db.ProviderPaymentQueueSortBy()
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(sortBy, "ID", "Name", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(sortBy, "ID", "Name", defaultValue), htmlOptions)
                 Case Enumerations.CalledFrom.ProviderReport
                     drpDownList.Add(1, "Provider Name")
                     drpDownList.Add(2, "Provider Type")
                     drpDownList.Add(3, "Zip Code")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.ProviderNonOpDays
                     drpDownList.Add(1, "Number of Non-Op Days")
                     drpDownList.Add(2, "Non-Op Type")
                     drpDownList.Add(3, "Provider Name")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 Case Enumerations.CalledFrom.RateTypeExceptionReport
                     drpDownList.Add(1, "Family")
                     drpDownList.Add(2, "Specialist")
                     drpDownList.Add(3, "Program")
 
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", defaultValue), htmlOptions)
 
                 ' An unlisted caller still gets a valid list with one "Default" option whose value
                 ' is 0.
                 Case Else
                     drpDownList.Add(0, "Default")
-                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0))
+                    ddlGroupingSort = helper.DropDownList(name, New SelectList(drpDownList, "Key", "Value", 0), htmlOptions)
             End Select
         End Using
 
