@@ -59,12 +59,17 @@ Public Module UIHelperExtension
             Dim cAnchor As New TagBuilder("a")
             cAnchor.MergeAttribute("href", "") 'prevents the browser from showing it as a link
             cAnchor.MergeAttribute("class", "input_clear_cntrl clear_btn")
-            cAnchor.MergeAttributes(New RouteValueDictionary(HtmlAttributes))
+            Dim anchorAttrs As New RouteValueDictionary(HtmlAttributes)
+            anchorAttrs.Remove("id")
+            anchorAttrs.Remove("name")
+            cAnchor.MergeAttributes(anchorAttrs)
             myHtml = cAnchor.ToString(TagRenderMode.StartTag)
 
             Dim urlHelper As New UrlHelper(helper.ViewContext.RequestContext)
             Dim image As New TagBuilder("img")
             Dim imageAttrs As New RouteValueDictionary(HtmlAttributes)
+            imageAttrs.Remove("id")
+            imageAttrs.Remove("name")
             imageAttrs.Item("src") = UrlHelperExtension.Image(urlHelper, "icons/close_16.png")
             image.MergeAttributes(imageAttrs)
             myHtml &= image.ToString
@@ -140,12 +145,17 @@ Public Module UIHelperExtension
             Dim cAnchor As New TagBuilder("a")
             cAnchor.MergeAttribute("href", "") 'prevents the browser from showing it as a link
             cAnchor.MergeAttribute("class", "input_clear_cntrl clear_btn")
-            cAnchor.MergeAttributes(New RouteValueDictionary(HtmlAttributes))
+            Dim anchorAttrs As New RouteValueDictionary(HtmlAttributes)
+            anchorAttrs.Remove("id")
+            anchorAttrs.Remove("name")
+            cAnchor.MergeAttributes(anchorAttrs)
             myHtml = cAnchor.ToString(TagRenderMode.StartTag)
 
             Dim urlHelper As New UrlHelper(helper.ViewContext.RequestContext)
             Dim image As New TagBuilder("img")
             Dim imageAttrs As New RouteValueDictionary(HtmlAttributes)
+            imageAttrs.Remove("id")
+            imageAttrs.Remove("name")
             imageAttrs.Item("src") = UrlHelperExtension.Image(urlHelper, "icons/close_16.png")
             image.MergeAttributes(imageAttrs)
             myHtml &= image.ToString
@@ -426,6 +436,7 @@ Public Function UI_GraphicalButton(helper As HtmlHelper, label As String, icon A
 
         Dim result As String = ""
         Dim mytext As String = StatusIndicatorText
+        Dim urlHelper As New UrlHelper(helper.ViewContext.RequestContext)
 
         If mytext.Length <= 0 Then mytext = label
 
@@ -615,6 +626,7 @@ Public Function UI_Image(helper As HtmlHelper, ByVal fileName As String, Optiona
 
         Dim imgElement As TagBuilder = New TagBuilder("img")
         imgElement.MergeAttributes(New RouteValueDictionary(htmlAttributes))
+        Dim urlHelper As New UrlHelper(helper.ViewContext.RequestContext)
         imgElement.MergeAttribute("src", Images(urlHelper) + fileName)
 
         Return MvcHtmlString.Create(imgElement.ToString(TagRenderMode.SelfClosing))
@@ -698,7 +710,7 @@ Public Function UI_Image(helper As HtmlHelper, ByVal fileName As String, Optiona
         inputElement.Attributes("value") = targetDropDownID
         inputElement.AddCssClass("drop_down_item_name")
 
-        If HtmlAttributes IsNot Nothing Then inputElement.MergeAttributes(HtmlAttributes)
+        If HtmlAttributes IsNot Nothing Then inputElement.MergeAttributes(New RouteValueDictionary(HtmlAttributes))
 
         Return MvcHtmlString.Create((inputElement.ToString(TagRenderMode.SelfClosing)))
 
@@ -720,7 +732,7 @@ Public Function UI_Image(helper As HtmlHelper, ByVal fileName As String, Optiona
     Public Function UI_BeginLabel(helper As HtmlHelper, color As Enumerations.LabelColor, Optional ByVal HtmlAttributes As Object = Nothing) As MvcHtmlString
 
         Dim containerElement As TagBuilder = New TagBuilder("div")
-        Dim containerAttributes As RouteValueDictionary = New RouteValueDictionary(HtmlAttributes)
+        Dim containerAttributes As RouteValueDictionary = If(TypeOf HtmlAttributes Is System.Collections.Generic.IDictionary(Of String, Object), New RouteValueDictionary(DirectCast(HtmlAttributes, System.Collections.Generic.IDictionary(Of String, Object))), New RouteValueDictionary(HtmlAttributes))
         containerAttributes("class") &= " html_label"
 
         Select Case color
@@ -789,7 +801,7 @@ Public Function UI_TruncateForMemo(helper As HtmlHelper, ID As Integer, Optional
         If InputString <> "" Then
             Dim SecondString As String = helper.FormatTabs(InputString)
             Dim ThirdString As String = helper.EscapeQuotes(helper.FormatReturns(SecondString))
-            Dim FirstString As String = ThirdString.Replace("<br />", "")
+            Dim FirstString As String = helper.FormatTabs(System.Web.HttpUtility.HtmlEncode(InputString)).Replace(vbLf, "")
             Dim ResultElement As TagBuilder = New TagBuilder("span")
 
             If Len(FirstString) > 100 Then
@@ -1160,6 +1172,7 @@ Public Function UI_SwapList(helper As HtmlHelper) As MvcHtmlString
         Dim removeInput As TagBuilder = New TagBuilder("input")
         Dim removeAllInput As TagBuilder = New TagBuilder("input")
 
+        Dim urlHelper As New UrlHelper(helper.ViewContext.RequestContext)
         addInput.MergeAttribute("src", Images(urlHelper) + "icons/forwd_24.png")
         addInput.MergeAttribute("type", "image")
         addInput.MergeAttribute("id", "addSwapList")
