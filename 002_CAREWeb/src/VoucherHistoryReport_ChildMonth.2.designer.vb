@@ -401,7 +401,7 @@ Partial Public Class VoucherHistoryReport_ChildMonth
         'TextBox14
         '
         Me.TextBox14.CanGrow = False
-        Me.TextBox14.DataField = "ProgramID"
+        Me.TextBox14.DataField = "ProgramName"
         Me.TextBox14.Height = 0.1667!
         Me.TextBox14.Left = 3.2086!
         Me.TextBox14.Name = "TextBox14"
