@@ -76,11 +76,12 @@ Partial Public Class FENVARIO9500DORTANORReport
 
         If txtMentalHealthCare_NonCertified_Footer.Value = True Then
             txtNonCertifiedTotal_FooterLabel.Value = "Non-Certified Children With Mental Health Consultant Services Recipient(s)"
-            ' The else branch does not reset NewPage, so a page break set here stays on for later
-            ' formats of this footer.
+            ' The else branch resets NewPage, so a page break set here applies only to this format
+            ' of the footer.
             NonCertifiedDaysOfEnrollmentFooter.NewPage = NewPage.After
         Else
             txtNonCertifiedTotal_FooterLabel.Value = "Non-Certified Children"
+            NonCertifiedDaysOfEnrollmentFooter.NewPage = NewPage.None
         End If
 
     End Sub
