@@ -593,6 +593,10 @@ Public Class ReportsCTests
                 "ReportHeaderVal", "1", "DueDate", "04/15/2026"))
             Assert.True(ReportsATests.Texts(file).Contains(layout.Value), "format " & layout.Key & ": " & ReportsATests.Texts(file))
         Next
+        ' Beanstalk (7): each line's Balance runs on within the family, 150 prior + 150 + 75.50 = 375.50 on the Fee March line.
+        Dim beanstalk = ReportsATests.Texts(WithOption("FamilyFeeStatement", "7", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1",
+            "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026", "ReportHeaderVal", "1", "DueDate", "04/15/2026")))
+        Assert.True(beanstalk.Contains("375.5000"), beanstalk)
         ' ZenvoTra (19) after a previous statement of March 10th: April's statement lists the lines since (the payment, not March's fees).
         Dim since = ReportsATests.Texts(WithOption("FamilyFeeStatement", "19", Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport",
             "DivisionID_SubForm", "1", "FamilyID", Fam.ToString(), "StartDate", "04/01/2026", "StopDate", "04/30/2026", "DueDate", "04/15/2026",
