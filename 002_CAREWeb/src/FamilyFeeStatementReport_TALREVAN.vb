@@ -48,8 +48,8 @@ Public Class FamilyFeeStatementReport_TALREVAN
         Me.Fields("AgencyCityStZip").Value = Me.Fields("AgencyCityStZip").Value
 
         ' A null, empty or one-byte logo is skipped, and the picture keeps its designer value. The
-        ' image is rebuilt from the bytes on every fetched row.
-        If imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
+        ' image is built from the bytes once, on the first fetched row.
+        If Me.LogoImage.Image Is Nothing AndAlso imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
             Dim agencyLogo As System.Drawing.Image = System.Drawing.Image.FromStream(New MemoryStream(imageByte))
             Me.LogoImage.Image = agencyLogo
         End If
