@@ -319,7 +319,7 @@ Public Class ReportsCTests
         ' Born March 1st 2022: four on the intake date, three the day before.
         Dim file = Post("/Reports/FamilyIntakeReport/DisplayReport", "FamilyID", Fam.ToString(), "ProviderID", Prov.ToString(), "TransactionTypeID", type.ToString(),
                         "IntakeDate", "03/01/2026", "AuthorizationDueDate", "03/15/2026")
-        AssertPdf(file, "Intake " & T, "Pat Fam" & T, "Provider " & T, "Kim Kid" & T, "4")
+        AssertPdf(file, "Intake " & T, "Pat Fam" & T, "Provider " & T, "Kid" & T & ", Kim", "4")
         Assert.Equal(3, Sql("SELECT ""ChildAge"" FROM ""srptFamilyIntake""(" & Prov & ", " & Fam & ", 0, false, false, '2026-02-28')"))
     End Sub
     <Fact>
