@@ -109,13 +109,13 @@ Partial Public Class FamilyNOAReport_ZALDEMEX_Default
         Else
             Me.fields("AppealsEmail_ZALDEMEX").Value = ""
         End If
-    End Sub
-    Private Sub FamilyNOAReport_ZALDEMEX_Default_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         ' Hide the section header if there are no hours defined
-        If (Me.Fields("HoursText").Value.ToString() = "") Then
+        If Convert.ToString(Me.Fields("HoursText").Value) = "" Then
             Me.Header.Visible = False
         End If
+    End Sub
+    Private Sub FamilyNOAReport_ZALDEMEX_Default_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         ' Get the children schedule from the DB and pass to subreport
         Dim sp As New List(Of System.Data.SqlClient.SqlParameter)
