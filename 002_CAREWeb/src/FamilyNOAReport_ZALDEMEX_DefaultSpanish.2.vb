@@ -111,11 +111,11 @@ Partial Public Class FamilyNOAReport_ZALDEMEX_DefaultSpanish
             Fields("AppealsEmail_ZALDEMEX").Value = ""
         End If
 
-    End Sub
-    Private Sub FamilyNOAReport_ZALDEMEX_DefaultSpanish_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
-        If Fields("HoursText").Value.ToString() = "" Then
+        If Convert.ToString(Fields("HoursText").Value) = "" Then
             Header.Visible = False
         End If
+    End Sub
+    Private Sub FamilyNOAReport_ZALDEMEX_DefaultSpanish_ReportStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.ReportStart
         ' Both stored procedures are keyed by the same notice ID parameter.
         Dim params As New List(Of SqlClient.SqlParameter)
         params.Add(New SqlClient.SqlParameter("@criNOAID", Parameters("@criNOAID").Value))
