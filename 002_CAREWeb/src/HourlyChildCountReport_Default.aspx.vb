@@ -102,11 +102,11 @@ Partial Public Class HourlyChildCountReport_Default
             End If
         Next
 
-        ' The distance from maximum enrollment is unsigned, so it does not show whether the class
-        ' is over or under. For example, with a maximum of 15, a ChildCount of 12 and a ChildCount
-        ' of 18 both give 3. It is computed for every record after the underscore fields are
-        ' processed, and it relies on the field added in DataInitialize.
-        Me.Fields("EnrollmentDifference").Value = Math.Abs(Me.Fields("ChildCount").Value - Me.Fields("MaximumEnrollment").Value)
+        ' The distance from maximum enrollment keeps its sign. For example, with a maximum of 15,
+        ' a ChildCount of 12 gives 3 and a ChildCount of 18 gives -3. It is computed for every
+        ' record after the underscore fields are processed, and it relies on the field added in
+        ' DataInitialize.
+        Me.Fields("EnrollmentDifference").Value = Me.Fields("MaximumEnrollment").Value - Me.Fields("ChildCount").Value
     End Sub
 
     Private Sub HourlyChildCountReport_Default_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
