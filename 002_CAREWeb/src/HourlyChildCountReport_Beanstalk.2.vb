@@ -55,10 +55,10 @@ Partial Public Class HourlyChildCountReport_Beanstalk
             End If
         Next
 
-        ' The absolute value hides direction: ChildCount 12 with MaximumEnrollment 15 gives 3, and
-        ' ChildCount 18 gives 3 as well. This must run after the loop above, because ChildCount
+        ' The difference keeps its sign: ChildCount 12 with MaximumEnrollment 15 gives 3, and
+        ' ChildCount 18 gives -3. This must run after the loop above, because ChildCount
         ' and MaximumEnrollment are read from the same Fields collection.
-        Me.Fields("EnrollmentDifference").Value = Math.Abs(Me.Fields("ChildCount").Value - Me.Fields("MaximumEnrollment").Value)
+        Me.Fields("EnrollmentDifference").Value = Me.Fields("MaximumEnrollment").Value - Me.Fields("ChildCount").Value
     End Sub
 
     Private Sub HourlyChildCountReport_Beanstalk_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
