@@ -83,9 +83,9 @@ Partial Public Class HourlyChildCountReport_SelvaVex_Summary
             Dim references = DirectCast(ProviderIDFooter.Controls($"txtDifference{i}"), GrapeCity.ActiveReports.SectionReportModel.TextBox)
             Dim totals = DirectCast(TypeIDFooter.Controls($"tot{i}"), GrapeCity.ActiveReports.SectionReportModel.TextBox)
             Dim maximumEnrollment = DirectCast(ProviderIDFooter.Controls($"txtMaximumEnrollment{i}"), GrapeCity.ActiveReports.SectionReportModel.TextBox)
-            ' The difference is unsigned. With a maximum of 15, a total of 12 and a total of 18
-            ' both show 3, so being over or under the maximum is not shown here.
-            references.Value = System.Math.Abs(totals.Value - maximumEnrollment.Value)
+            ' The difference keeps its sign. With a maximum of 15, a total of 12 shows 3 and a
+            ' total of 18 shows -3.
+            references.Value = maximumEnrollment.Value - totals.Value
         Next
     End Sub
     Private Sub HourlyChildCountReport_SelvaVex_Summary_PageStart(sender As Object, e As EventArgs) Handles Me.PageStart
