@@ -491,9 +491,9 @@ Partial Public Class FoodProgramApplicationReport_Spanish
         Me.txtCounter.Style = "background-color: White; color: Black; font-size: 8pt; font-weight: normal; tex" &
     "t-align: left"
         Me.txtCounter.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
-        Me.txtCounter.SummaryGroup = "DetailTypeHeader"
+        Me.txtCounter.SummaryGroup = "DetailTypeHeaderSpanish"
         Me.txtCounter.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.txtCounter.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.txtCounter.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.txtCounter.Tag = "DetailType=2"
         Me.txtCounter.Text = "=1"
         Me.txtCounter.Top = 0.051!
