@@ -180,9 +180,9 @@ Partial Public Class FoodProgramApplicationReport_Spanish
         'We need to format this field as follows: Categorically Eligible ( )Yes Income Eligible ( )Yes AND display back
         'Once we can not determinate at SSN nevel if this person has Categorically Eligible program benefits here
         'we get the master conditiona: To show this, there is not any program benefits neither for family member 1 nor foster child and we need a value for WaiveFoodProgramEligibility to be true. If this value is null or set to false we can say this family has no Categorically Eligible.
-        Dim HasCategoricallyFree As Boolean = IsDBNull(txtFDPIRID.Value) And _
-                                              IsDBNull(txtCalWORKsID.Value) And _
-                                              IsDBNull(txtCaseNumber.Value)
+        Dim HasCategoricallyFree As Boolean = IsDBNull(Fields(txtFDPIRID.DataField).Value) And _
+                                              IsDBNull(Fields(txtCalWORKsID.DataField).Value) And _
+                                              IsDBNull(Fields(txtCaseNumber.DataField).Value)
 
         ' A null waiver counts as 0. Both -1 and 1 count as set, and any other value does not.
         Dim CategoricallyFree As Boolean = Math.Abs(System.Convert.ToInt32(IIf(IsDBNull(Me.Fields("WaiveFoodProgramEligibility").Value), 0, Me.Fields("WaiveFoodProgramEligibility").Value))) = 1
