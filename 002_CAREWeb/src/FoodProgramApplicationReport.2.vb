@@ -74,10 +74,10 @@ Partial Public Class FoodProgramApplicationReport
         Dim collectReduced As Boolean = Math.Abs(Convert.ToInt32(DefaultIfEmpty(Fields("FoodProgramReduced").Value, 0))) <> 0
         Dim collectIneligible As Boolean = Math.Abs(Convert.ToInt32(DefaultIfEmpty(Fields("FoodProgramIneligible").Value, 0))) <> 0
 
-        ' With the waiver, Free is False and Base is True. With an ID and no waiver, Free is True.
-        ' With no ID, the collected Free, Reduced and Ineligible flags decide.
+        ' With the waiver, Free and Reduced are False and Base is True. With an ID and no waiver,
+        ' Free is True. With no ID, the collected Free, Reduced and Ineligible flags decide.
         Fields("Free").Value = CBool(IIf(categoricallyFree, 0, IIf(missingIds, collectFree, 1)))
-        Fields("ReducedPrice").Value = CBool(IIf(missingIds, collectReduced, 0))
+        Fields("ReducedPrice").Value = CBool(IIf(categoricallyFree, 0, IIf(missingIds, collectReduced, 0)))
         Fields("Base").Value = CBool(IIf(categoricallyFree, 1, IIf(missingIds, collectIneligible, 0)))
 
         ' The monthly total is multiplied by 12 to give a yearly figure, e.g. 2,500.00 becomes
