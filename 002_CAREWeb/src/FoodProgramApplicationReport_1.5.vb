@@ -55,11 +55,11 @@ Partial Public Class FoodProgramApplicationReport_1
         Dim freeEligible As Boolean = Math.Abs(Convert.ToInt32(DefaultIfEmpty(Fields("FoodProgramFree").Value, 0))) <> 0
         Dim reducedEligible As Boolean = Math.Abs(Convert.ToInt32(DefaultIfEmpty(Fields("FoodProgramReduced").Value, 0))) <> 0
         Dim baseEligible As Boolean = Math.Abs(Convert.ToInt32(DefaultIfEmpty(Fields("FoodProgramIneligible").Value, 0))) <> 0
-        ' Truth table for these three boxes. Waived: Free off and Base on. Case number present and
-        ' not waived: Free on, Reduced and Base off. No case number: each box takes its stored
-        ' flag. ReducedPrice ignores the waiver.
+        ' Truth table for these three boxes. Waived: Free and Reduced off and Base on. Case number
+        ' present and not waived: Free on, Reduced and Base off. No case number: each box takes its
+        ' stored flag.
         Fields("Free").Value = CBool(IIf(waived, 0, IIf(noCaseNumberEntered, freeEligible, 1)))
-        Fields("ReducedPrice").Value = CBool(IIf(noCaseNumberEntered, reducedEligible, 0))
+        Fields("ReducedPrice").Value = CBool(IIf(waived, 0, IIf(noCaseNumberEntered, reducedEligible, 0)))
         Fields("Base").Value = CBool(IIf(waived, 1, IIf(noCaseNumberEntered, baseEligible, 0)))
 
         'Multiply Total Household by 12 (display yearly amount)
