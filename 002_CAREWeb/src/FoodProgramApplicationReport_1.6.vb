@@ -47,11 +47,11 @@ Partial Public Class FoodProgramApplicationReport_1
                 Math.Abs(Convert.ToInt32(Utilities.DefaultIfEmpty(txtFoodProgramIneligible.Value, 0))) <> 0
 
             ' IIf evaluates every branch, and its 0 or 1 result becomes a Boolean. A waiver hides
-            ' Free and shows Base. Without a waiver and with noCaseNumberEntered False, Free shows
+            ' Free and Reduced and shows Base. Without a waiver and with noCaseNumberEntered False, Free shows
             ' and Reduced and Base hide. Otherwise each mark follows its own field.
             Dim isFreeNoInfo As Boolean = IIf(isWaiveFPEligibility, 0,
                                              IIf(noCaseNumberEntered, isFree, 1))
-            Dim isReducedNoInfo As Boolean = IIf(noCaseNumberEntered, isReduced, 0)
+            Dim isReducedNoInfo As Boolean = IIf(isWaiveFPEligibility, 0, IIf(noCaseNumberEntered, isReduced, 0))
             Dim isBaseNoInfo As Boolean = IIf(isWaiveFPEligibility, 1,
                                              IIf(noCaseNumberEntered, (isIneligible), 0))
 
