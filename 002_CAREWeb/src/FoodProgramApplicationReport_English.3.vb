@@ -40,9 +40,10 @@ Partial Public Class FoodProgramApplicationReport_English
         Dim IsBase As Boolean = Math.Abs(Convert.ToInt32(Utilities.DefaultIfEmpty(Fields.Item("FoodProgramIneligible").Value, 0))) <> 0
 
         ' With any ID present and no waiver, Free is true and ReducedPrice and Base are false.
-        ' With no ID, each follows its stored flag. A waiver always forces Free off and Base on.
+        ' With no ID, each follows its stored flag. A waiver always forces Free and ReducedPrice
+        ' off and Base on.
         Fields.Item("Free").Value = CBool(IIf(IgnoreIncomeBool, 0, IIf(CategoricFreeBool, IsFree, 1)))
-        Fields.Item("ReducedPrice").Value = CBool(IIf(CategoricFreeBool, IsReduced, 0))
+        Fields.Item("ReducedPrice").Value = CBool(IIf(IgnoreIncomeBool, 0, IIf(CategoricFreeBool, IsReduced, 0)))
         Fields.Item("Base").Value = CBool(IIf(IgnoreIncomeBool, 1, IIf(CategoricFreeBool, IsBase, 0)))
 
         ' Converts the monthly figure to annual, so 2,500 becomes 30,000. A null total stays null
