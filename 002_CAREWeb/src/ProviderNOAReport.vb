@@ -88,13 +88,16 @@ Public Class ProviderNOAReport
     End Sub
 
     Private Sub NOAPageHeader_Format(sender As Object, e As EventArgs) Handles NOAPageHeader.Format
-        ' This only ever hides the label and nothing here shows it again, so once it is hidden it
-        ' stays hidden on later headers.
+        ' A label follows its rate type box otherwise, so one hidden in ReportStart stays hidden.
         If Utilities.DefaultIfEmpty(Me.txtRegRateType.Value, "") = "" Then
             Me.lblRegularRates.Visible = False
+        Else
+            Me.lblRegularRates.Visible = Me.txtRegRateType.Visible
         End If
         If Utilities.DefaultIfEmpty(Me.txtVacRateType.Value, "") = "" Then
             Me.lblVacationRates.Visible = False
+        Else
+            Me.lblVacationRates.Visible = Me.txtVacRateType.Visible
         End If
     End Sub
 
