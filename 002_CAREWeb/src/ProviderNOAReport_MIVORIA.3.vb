@@ -9,10 +9,14 @@ Partial Public Class ProviderNOAReport_MIVORIA
         ' Regular and vacation headings are checked separately; either can be hidden alone.
         If Utilities.DefaultIfEmpty(txtRegRateType.Value, "") = "" Then
             lblRegularRates.Visible = False
+        Else
+            lblRegularRates.Visible = txtRegRateType.Visible
         End If
 
         If Utilities.DefaultIfEmpty(txtVacRateType.Value, "") = "" Then
             lblVacationRates.Visible = False
+        Else
+            lblVacationRates.Visible = txtVacRateType.Visible
         End If
 
     End Sub
