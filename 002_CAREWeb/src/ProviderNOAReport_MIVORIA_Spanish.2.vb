@@ -102,10 +102,9 @@ Partial Public Class ProviderNOAReport_MIVORIA_Spanish
     End Sub
 
     Private Sub GroupHeader4_Format(sender As Object, e As EventArgs) Handles GroupHeader4.Format
-        ' These lines only ever hide the labels. Once a group without a rate type hides them, they
-        ' stay hidden for every later group.
-        If DefaultIfEmpty(txtRegRateType.Value, "") = "" Then lblRegularRates.Visible = False
-        If DefaultIfEmpty(txtVacRateType.Value, "") = "" Then lblVacationRates.Visible = False
+        ' A label follows its rate type box otherwise, so one hidden in ReportStart stays hidden.
+        lblRegularRates.Visible = DefaultIfEmpty(txtRegRateType.Value, "") <> "" AndAlso txtRegRateType.Visible
+        lblVacationRates.Visible = DefaultIfEmpty(txtVacRateType.Value, "") <> "" AndAlso txtVacRateType.Visible
     End Sub
 
     Private Sub ProviderNOAReport_MIVORIA_Spanish_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
