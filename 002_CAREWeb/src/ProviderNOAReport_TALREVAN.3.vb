@@ -95,11 +95,16 @@ Partial Public Class ProviderNOAReport_TALREVAN
 
     Private Sub NOAPageHeader_Format(sender As Object, e As EventArgs) Handles NOAPageHeader.Format
         ' A rates heading is hidden when its rate type text box is empty.
+        ' Otherwise it shows unless ReportStart hid it with its schedule heading.
         If DefaultIfEmpty(txtRegRateType.Value, "") = "" Then
             lblRegularRates.Visible = False
+        Else
+            lblRegularRates.Visible = lblRegularSchedule.Visible
         End If
         If DefaultIfEmpty(txtVacRateType.Value, "") = "" Then
             lblVacationRates.Visible = False
+        Else
+            lblVacationRates.Visible = lblVacationSchedule.Visible
         End If
 
         ' Every fixed-fee heading, line and total label is shown only when the header value equals
