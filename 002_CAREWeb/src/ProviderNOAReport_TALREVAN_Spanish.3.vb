@@ -110,8 +110,8 @@ Partial Public Class ProviderNOAReport_TALREVAN_Spanish
     End Sub
 
     ''' <summary>
-    ''' Runs for each page header. The rate labels are only ever switched off here, so once hidden
-    ''' they stay hidden on later pages.
+    ''' Runs for each page header. The rate labels are switched off when there is no rate type and
+    ''' on again when there is one.
     ''' </summary>
     Private Sub NOAPageHeader_Format(sender As Object, e As EventArgs) Handles NOAPageHeader.Format
         'Turn OFF the labels if there is no rate information
@@ -119,11 +119,15 @@ Partial Public Class ProviderNOAReport_TALREVAN_Spanish
         'Assign the Regular rate labels
         If Utilities.DefaultIfEmpty(Me.txtRegRateType.Value, "") = "" Then
             Me.lblRegularRates.Visible = False
+        Else
+            Me.lblRegularRates.Visible = True
         End If
 
         'Assign the vacation rate labels
         If Utilities.DefaultIfEmpty(Me.txtVacRateType.Value, "") = "" Then
             Me.lblVacationRates.Visible = False
+        Else
+            Me.lblVacationRates.Visible = True
         End If
 
         'Fixed Fees
