@@ -106,14 +106,17 @@ Partial Public Class ProviderNOAReport_Windows
 
 	Private Sub NOAPageHeader_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles NOAPageHeader.Format
 
-		' This only ever hides the label. Nothing makes it visible again, so once hidden it stays
-		' hidden on later pages.
+		' A label follows its rate type box otherwise, so one hidden in ReportStart stays hidden.
 		If Utilities.DefaultIfEmpty(txtRegRateType.Value, "") = "" Then
 			lblRegularRates.Visible = False
+		Else
+			lblRegularRates.Visible = txtRegRateType.Visible
 		End If
 
 		If Utilities.DefaultIfEmpty(txtVacRateType.Value, "") = "" Then
 			lblVacationRates.Visible = False
+		Else
+			lblVacationRates.Visible = txtVacRateType.Visible
 		End If
 
 	End Sub
