@@ -27,7 +27,7 @@ Public Class ProviderNOATerminationReport_TALREVAN
         Fields("PrintDate").Value = Date.Now
 
 
-        If (Not (Fields("Image")) Is Nothing) And (Fields("Image").Value IsNot DBNull.Value) And Not (Fields("Image") Is DBNull.Value) Then
+        If (Not (Fields("Image")) Is Nothing) AndAlso (Fields("Image").Value IsNot DBNull.Value) AndAlso Not (Fields("Image") Is DBNull.Value) Then
             Dim logoImg As System.Drawing.Image
             Dim logoBinary() As Byte = CType(Fields("Image").Value(), Byte())
             ' An array of zero or one byte leaves the logo image unchanged.
