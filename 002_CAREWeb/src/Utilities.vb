@@ -773,8 +773,8 @@ Public Module Utilities
 
         Else
 
-            criServiceDateFrom = CDate(DefaultIfEmpty(form("ServiceDateFrom"), Nothing))
-            criServiceDateTo = CDate(DefaultIfEmpty(form("ServiceDateTo"), Nothing))
+            criServiceDateFrom = If(DefaultIfEmpty(form("ServiceDateFrom"), Nothing) Is Nothing, CType(Nothing, Date?), CDate(form("ServiceDateFrom")))
+            criServiceDateTo = If(DefaultIfEmpty(form("ServiceDateTo"), Nothing) Is Nothing, CType(Nothing, Date?), CDate(form("ServiceDateTo")))
 
         End If
 
