@@ -305,8 +305,8 @@ Public Class ReportsETests
         Assert.DoesNotContain("(-123.6000)", garnishments)
         ' One provider garnished of the batch's two: the count printed before its label.
         Assert.Equal("1", System.Text.RegularExpressions.Regex.Match(garnishments, "\(([^()]*)\) Tj[^(]*\(Provider Count:\)").Groups(1).Value)
-        ' The amount column lies past the 8.5 in paper (print width 10 in): it prints on a following page, within its 612 pt.
-        Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 0, 612)
+        ' The 10 in layout prints on landscape paper: the amount column lies within the page's 792 pt, past a portrait page's 612.
+        Assert.InRange(Double.Parse(System.Text.RegularExpressions.Regex.Match(garnishments, "([\d.]+) [\d.]+ Td \(123\.6000\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 612, 792)
         ' The Detail summary lists each of the batch's rate groups once, as its row (02/01/26 but the 50's 02/11/26), the 100s as
         ' one (8 units, 800.00); its Detail, laid out 0 high and unable to grow, prints no detail row (2/1/26) under it.
         Dim detail = Report("/Reports/VoucherReport/DisplayReport", form.Replace("ReportFormat=5", "ReportFormat=2"))
