@@ -109,7 +109,7 @@ Partial Public Class FamilyFeeStatementReport_OBTETRA
             ' A negative prior amount is a credit, so no due date is shown.
             If txtFinalPriorCharges.Value < 0 Then
                 txtPPDueDate.Visible = False
-                lblPPlanDueBy.Visible = False
+                lblPPDueBySpanish.Visible = False
             End If
         Else
             lblPPAmount.Visible = True
