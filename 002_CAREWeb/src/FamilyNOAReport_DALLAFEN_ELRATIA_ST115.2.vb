@@ -71,6 +71,7 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIA_ST115
         Fields("ProviderZipCode1").Value = Utilities.FormatField(Fields("ProviderZipCode1").Value, "ZipCode")
         Fields("ProviderZipCode2").Value = Utilities.FormatField(Fields("ProviderZipCode2").Value, "ZipCode")
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyPhone").Value, "PhoneNumber")
+        Fields("AgencyCityStateZipFormatted").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZipCode").Value, False)
         'END ADDED FOR #1082
     End Sub
 
