@@ -89,8 +89,8 @@ Partial Public Class FamilyNOAReport_DALLAFEN_VALSATROSpanish_ST106
 
         ' Builds "City, State", so "Springfield" and "IL" give "Springfield, IL". The same pattern
         ' is used for the agency below.
-        Me.Fields("ProviderCityState").Value = Utilities.Nz(Me.Fields("ProviderCity").Value, "") & Utilities.Nz(", " & Me.Fields("ProviderState").Value, "")
-        Me.Fields("AgencyCityState").Value = Utilities.Nz(Me.Fields("AgencyCity").Value, "") & Utilities.Nz(", " & Me.Fields("AgencyState").Value, "")
+        Me.Fields("ProviderCityState").Value = Utilities.Nz(Me.Fields("ProviderCity").Value, "") & If(Utilities.Nz(Me.Fields("ProviderState").Value, "") = "", "", ", " & Me.Fields("ProviderState").Value)
+        Me.Fields("AgencyCityState").Value = Utilities.Nz(Me.Fields("AgencyCity").Value, "") & If(Utilities.Nz(Me.Fields("AgencyState").Value, "") = "", "", ", " & Me.Fields("AgencyState").Value)
         Me.Fields("FormattedAgencyPhone").Value = Utilities.FormatField(Me.Fields("AgencyPhone").Value, "PhoneNumber")
 
         'Display Description
