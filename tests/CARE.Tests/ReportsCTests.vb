@@ -666,6 +666,15 @@ Public Class ReportsCTests
         AssertPdf(file, "Pat Fam" & T)
     End Sub
 
+    ''' <summary>Bulk family letters (type 6) print the family's ID in the page footer, for the external distributors.</summary>
+    <Fact>
+    Public Sub J160_BulkFamilyLettersShowTheFamilyID()
+        Dim file = Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "6", "EffectiveDate", "03/31/2026",
+            "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
+            "GivenDate", "03/31/2026", "NOAText", "Letter " & T, "Mailed", "true")
+        AssertPdf(file, "Family ID:")
+    End Sub
+
     ''' <summary>The standard DALLAFEN referral (ST1-09) and ineligibility (ST1-16) letters greet the parent by name.</summary>
     <Theory>
     <InlineData("Referral", "\(Dear\) Tj ET\s+BT [^(]*\(Pat Fam{T}\) Tj")>
