@@ -20,7 +20,7 @@ Module Gateway
                 Answer(context)
             Catch ex As Exception
                 Console.WriteLine(ex.ToString())
-                context.Response.StatusCode = 400
+                context.Response.StatusCode = HttpStatusCode.BadRequest
                 context.Response.Close()
             End Try
         Loop
