@@ -25,9 +25,9 @@ Public NotInheritable Class NpgsqlProviderServices
         Dim cmd = SqlGenerator.CreateCommand(commandTree)
         Select Case commandTree.CommandTreeKind
             Case DbCommandTreeKind.Function
-                Return CreateCommandDefinition(New FunctionCommand(cmd, DirectCast(commandTree, DbFunctionCommandTree).ResultType Is Nothing))
+                Return CreateCommandDefinition(New BufferedCommand(cmd, DirectCast(commandTree, DbFunctionCommandTree).ResultType Is Nothing))
             Case DbCommandTreeKind.Query
-                Return CreateCommandDefinition(New FunctionCommand(cmd, False))
+                Return CreateCommandDefinition(New BufferedCommand(cmd, False))
         End Select
         Return CreateCommandDefinition(cmd)
     End Function

@@ -9,7 +9,7 @@
 Imports System.Data.Common
 Imports Npgsql
 
-Friend NotInheritable Class FunctionCommand
+Friend NotInheritable Class BufferedCommand
     Inherits DbCommand
     Implements ICloneable
 
@@ -22,7 +22,7 @@ Friend NotInheritable Class FunctionCommand
     End Sub
 
     Public Function Clone() As Object Implements ICloneable.Clone
-        Return New FunctionCommand(_inner.Clone(), _nonQuery)
+        Return New BufferedCommand(_inner.Clone(), _nonQuery)
     End Function
 
     Public Overrides Function ExecuteNonQuery() As Integer
