@@ -414,7 +414,7 @@ Public Class ChildRepository
     Public Function UpdateCD9608(ByVal child As Child) As Child
         If CD9608SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(child.ID, "Child"), "Edit") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, child.FamilyID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Family, child.FamilyID) Then
                     If CustomPropertiesValidations.Validate(child) Then
                         If CD9608Validations.Validate(child) Then
                             SaveChanges()
@@ -439,7 +439,7 @@ Public Class ChildRepository
     Public Function UpdateEmergencyContactInfo(ByVal child As Child) As Child
         If EmergencyContactInfoSecurityValidations.HasEditRights("You do not have premission to edit child emergency contact Information", 0) Then
             If SecurityValidations.CheckDivisionRights(UserID, GetFamilyDivisionID(child.ID, "Child"), "Edit") Then
-                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", 0, child.FamilyID) Then
+                If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Edit", DataRestriction.Family, child.FamilyID) Then
                     If CustomPropertiesValidations.Validate(child) Then
                         SaveChanges()
                         Return child

@@ -48,7 +48,7 @@ Public Class ScheduleDetailTempRepository
         If SecurityValidations.HasAddRights(cannotAddMessage, 0) Then
             If hasRights Then
                 If SecurityValidations.CheckUserDataRestrictionRights(userID, "Add", 0, UserFamilyID) Then
-                    If SecurityValidations.CheckUserDataRestrictionRights(userID, "Add", 1, UserProviderID) Then
+                    If SecurityValidations.CheckUserDataRestrictionRights(userID, "Add", DataRestriction.Provider, UserProviderID) Then
                         If CustomPropertiesValidations.Validate(record) Then
                             If primaryValidator.Validate(record) Then
                                 ' FixTimes runs before the midnight check, so a time that FixTimes
