@@ -69,7 +69,7 @@ Public Class AttendanceFeeScreenTests
     End Function
 
     <Fact>
-    Public Sub J076_MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
+    Public Sub MonthlyAttendanceIsCalculatedFromTheScheduleSubmittedAndADuplicateRefused()
         Dim d As New AttendanceFeeData
         Assert.Contains("name=""StartDate""", Site.GetPage("/AttendanceTracking/AttendanceEntry/Index?AttendanceView=1"))
         Assert.Contains("""result"":true,""isValidRights"":1", Site.Post(Button("/AttendanceTracking/AttendanceEntry?AttendanceView=1", "Calculate"), March(d)))
@@ -91,7 +91,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J076_BulkAttendanceOfAProvidersChildrenWithAndWithoutAClassroomIsListedAndSubmitted()
+    Public Sub BulkAttendanceOfAProvidersChildrenWithAndWithoutAClassroomIsListedAndSubmitted()
         Dim d As New AttendanceFeeData
         Dim classroom = CStr(AttendanceFeeData.Scalar("INSERT INTO ""tblClassroom"" (""ProviderID"",""ClassName"",""MentalHealthCare"") VALUES (@p0,'Room',false) RETURNING ""ClassroomID""", d.ProviderID))
         AttendanceFeeData.Execute("UPDATE ""tblSchedule"" SET ""ClassroomID"" = @p0 WHERE ""ScheduleID"" = @p1", CInt(classroom), d.ScheduleID)
@@ -120,7 +120,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J076_TheEntryFillsTheNamesTheGridChecksEachDaysAbsenceBeforeItPostsAndOpensADaysNewLine()
+    Public Sub TheEntryFillsTheNamesTheGridChecksEachDaysAbsenceBeforeItPostsAndOpensADaysNewLine()
         Dim d As New AttendanceFeeData
         Dim index = Site.GetPage("/AttendanceTracking/AttendanceEntry?AttendanceView=1")
         Assert.StartsWith("Kim Child", Site.GetPage(Fill(index, "PopulateChildName") & "?ChildID=" & d.ChildID))
@@ -137,7 +137,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J077_SubmittedAttendanceIsFoundInHistoryAndDeleted()
+    Public Sub SubmittedAttendanceIsFoundInHistoryAndDeleted()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
@@ -149,7 +149,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J077_ADayOfAttendanceIsDeletedWithItsDetails()
+    Public Sub ADayOfAttendanceIsDeletedWithItsDetails()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
@@ -161,7 +161,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J077_TheHistoryOpensInPlaceAndItsDeleteIsRefusedWhileTheFamilyIsLocked()
+    Public Sub TheHistoryOpensInPlaceAndItsDeleteIsRefusedWhileTheFamilyIsLocked()
         Dim d As New AttendanceFeeData
         AttendanceFeeData.Execute("SELECT ""sfrmAttendanceEntry_DefaultAttendance""(@p0, @p1, @p2, @p3), ""sfrmAttendanceEntry_SubmitAttendance""(@p0, @p1, @p2, @p3)",
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
@@ -180,7 +180,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J078_TheNewSheetFillsInTheChildsProvider()
+    Public Sub TheNewSheetFillsInTheChildsProvider()
         Dim d As New AttendanceFeeData
         Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")
         Assert.Contains($"""pvID"":{d.ProviderID}", Site.GetPage(Fill(page, "ChildProviderInfo") & $"?ChildID={d.ChildID}&StartDate=03/01/2025&StopDate=03/31/2025"))
@@ -195,7 +195,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J078_AnAttendanceSheetIsCreatedWithItsFirstStatus()
+    Public Sub AnAttendanceSheetIsCreatedWithItsFirstStatus()
         Dim d As New AttendanceFeeData
         Dim page = Site.GetPage("/AttendanceTracking/AttendanceSheet/NewAttendanceSheet")
         Assert.Contains("name=""ProgramID""", page)
@@ -208,7 +208,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J079_ASheetStatusIsLoggedWithAControlNumberAndFoundBySearch()
+    Public Sub ASheetStatusIsLoggedWithAControlNumberAndFoundBySearch()
         Dim d As New AttendanceFeeData
         Dim sheet = CInt(AttendanceFeeData.Scalar("INSERT INTO ""tblTimeSheet"" (""ChildID"",""ProviderID"",""StartDate"",""StopDate"",""DateCreated"",""UserID"") VALUES (@p0,@p1,'2025-03-01','2025-03-31',now(),1) RETURNING ""TimeSheetID""", d.ChildID, d.ProviderID))
         Dim status = AttendanceFeeData.Scalar("INSERT INTO ""tlkpTimeSheetStatus"" (""TimeSheetStatus"",""TimeSheetStatusCode"",""TimeSheetStatusInactive"") VALUES ('Received','R',false) RETURNING ""TimeSheetStatusID""").ToString()
@@ -225,7 +225,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J082_FeesAreCalculatedEditedSubmittedToTheQueueAndADuplicateFlagged()
+    Public Sub FeesAreCalculatedEditedSubmittedToTheQueueAndADuplicateFlagged()
         Dim d As New AttendanceFeeData
         Dim criteria As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "PreviouslyBilled", "2"}
         Assert.Contains("""result"":true", Site.Post(Button("/FamilyFee/FamilyFeeEntry", "Calculate"), criteria))
@@ -245,7 +245,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J082_TheEntryOpensFeesByClassroomTheTotalAndANewLineOfTheFamilysChildren()
+    Public Sub TheEntryOpensFeesByClassroomTheTotalAndANewLineOfTheFamilysChildren()
         Dim d As New AttendanceFeeData
         Dim index = Site.GetPage("/FamilyFee/FamilyFeeEntry")
         Dim criteria = $"DivisionID=1&FamilyID={d.FamilyID}&StartDate=03/01/2025&StopDate=03/31/2025&PreviouslyBilled=2&DataSource=2"
@@ -258,7 +258,7 @@ Public Class AttendanceFeeScreenTests
 
     ''' <summary>J082: a line entered on the new fee entry form is stored with the payment type the entry names by its code, 05.</summary>
     <Fact>
-    Public Sub J082_ANewFeeLineIsStoredWithTheFamilyFeePaymentType()
+    Public Sub ANewFeeLineIsStoredWithTheFamilyFeePaymentType()
         Dim d As New AttendanceFeeData
         Dim newLine = Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeEntry"), "href=""([^""]*)"">New fee entry<").Groups(1).Value)
         Dim careTime = AttendanceFeeData.Scalar("SELECT min(""CareTimeID"") FROM ""tlkpCareTime""").ToString()
@@ -269,7 +269,7 @@ Public Class AttendanceFeeScreenTests
 
     ''' <summary>J082: the fee summary of more families than a page holds links its next page (ShowDetailPage), which lists the rest.</summary>
     <Fact>
-    Public Sub J082_TheFeeSummaryLinksItsNextPage()
+    Public Sub TheFeeSummaryLinksItsNextPage()
         Dim specialist = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""Active"") VALUES ('Sue', @p0, true) RETURNING ""SpecialistID""", "Pages" & TestData.UniqueText())
         For i = 1 To 21
             AttendanceFeeData.Execute("INSERT INTO ""tlnkFamilySpecialist"" (""FamilyID"", ""SpecialistID"", ""PrimarySpecialist"") VALUES (@p0, @p1, true)", New AttendanceFeeData().FamilyID, specialist)
@@ -285,7 +285,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J085_TheQueueIsListedAndPostedAsAnInvoice()
+    Public Sub TheQueueIsListedAndPostedAsAnInvoice()
         Dim d As New AttendanceFeeData
         Dim filter As String() = {"DivisionID", "1", "FamilyID", d.FamilyID, "StartDate", "03/01/2025", "StopDate", "03/31/2025", "InvoiceDate", "04/01/2025"}
         ' With no default invoice date (DefaultInvoiceDate 0) the field opens empty, not as the least date.
@@ -305,7 +305,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J080_ACashReceiptIsAppliedToTheInvoicePostedAndPrinted()
+    Public Sub ACashReceiptIsAppliedToTheInvoicePostedAndPrinted()
         Dim d As New AttendanceFeeData
         Dim invoice = d.PostMarchFees()
         Dim payment = CInt(AttendanceFeeData.Scalar("SELECT min(""TransactionTypeID"") FROM ""tlkpTransactionType"" WHERE trim(""TransactionTypeCode"") = '02'"))
@@ -331,7 +331,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J080_TheReceiptChecksItsReferenceBeforeItIsAppliedAndShowsAnInvoicesTransactionsInPlace()
+    Public Sub TheReceiptChecksItsReferenceBeforeItIsAppliedAndShowsAnInvoicesTransactionsInPlace()
         Dim d As New AttendanceFeeData
         Dim invoice = d.PostMarchFees()
         Dim check = Regex.Match(Site.GetPage("/FamilyFee/CashReceiptEntry"), "data-checks='\[\{""url"":""([^""]*)"",""get"":true,""flag"":""exists""").Groups(1).Value
@@ -348,7 +348,7 @@ Public Class AttendanceFeeScreenTests
     ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice): the invoice
     ''' list shows each applied, and each lowers the family's balance once posted.</summary>
     <Fact>
-    Public Sub J080_TheReceiptsInvoicesTakeTheAmountAppliedAndItsProgramsAndNewInvoiceOpen()
+    Public Sub TheReceiptsInvoicesTakeTheAmountAppliedAndItsProgramsAndNewInvoiceOpen()
         Dim d As New AttendanceFeeData
         Dim invoice = d.PostMarchFees()
         Dim screen = "/FamilyFee/CashReceiptEntry"
@@ -371,7 +371,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J081_J083_J085_TheFeeScreensFillInTheFamilysName()
+    Public Sub TheFeeScreensFillInTheFamilysName()
         Dim d As New AttendanceFeeData
         Dim name = CStr(AttendanceFeeData.Scalar("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", d.FamilyID))
         For Each screen In {"FamilyFeeAdjustment", "FamilyFeeHistory", "FamilyFeeQueue"}
@@ -383,7 +383,7 @@ Public Class AttendanceFeeScreenTests
     ''' <summary>J083, J156: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
     ''' of that month (the standard format reads the month from Month and Year), and the other formats' page the fields their layouts read.</summary>
     <Fact>
-    Public Sub J083_J156_TheStatementIsPrintedFromItsPageForItsMonth()
+    Public Sub TheStatementIsPrintedFromItsPageForItsMonth()
         Dim d As New AttendanceFeeData
         d.PostMarchFees()
         ' The month and year that the statement's date is built from are refused empty on both pages.
@@ -427,7 +427,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J081_AnAdjustmentForAChangedIncomeIsCalculatedAndPosted()
+    Public Sub AnAdjustmentForAChangedIncomeIsCalculatedAndPosted()
         Dim d As New AttendanceFeeData
         d.PostMarchFees()
         d.SetIncome(5000)
@@ -446,7 +446,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J083_APostedTransactionIsVoidedFromHistory()
+    Public Sub APostedTransactionIsVoidedFromHistory()
         Dim d As New AttendanceFeeData
         Dim invoice = d.PostMarchFees()
         Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
@@ -461,7 +461,7 @@ Public Class AttendanceFeeScreenTests
     ''' <summary>J083: the history offers its Add; a line added asks its transaction type, which the ledger's key requires, and is
     ''' stored under it with an invoice of its own (number and date), whose Detail shows the line and whose Void voids it alone.</summary>
     <Fact>
-    Public Sub J083_ALineAddedToTheHistoryIsStoredUnderItsTransactionTypeAndInvoice()
+    Public Sub ALineAddedToTheHistoryIsStoredUnderItsTransactionTypeAndInvoice()
         Dim d As New AttendanceFeeData
         Dim march = d.PostMarchFees()
         Dim search = $"/FamilyFee/FamilyFeeHistory/ShowSummary?divisionID=0&familyID={d.FamilyID}&dataSource=1&balanceType=0&familyTerminationStatus=2&void=2&agencyID=0&limitToProgram=false"
@@ -482,7 +482,7 @@ Public Class AttendanceFeeScreenTests
     End Sub
 
     <Fact>
-    Public Sub J084_ProjectedFeesListOverADateRange()
+    Public Sub ProjectedFeesListOverADateRange()
         Dim d As New AttendanceFeeData
         ' The family screen runs the projection where the option is on.
         Site.Post("/Utilities/SystemOption/UpdateOptions", "OptionCategory", "General", "Enable9600FamilyFeeProjection", "1")
@@ -506,7 +506,7 @@ Public Class AttendanceFeeScreenTests
     ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
     ''' which projects the family's fees (84.00 in March) as the projection without it does, and leaves the fee entry's results.</summary>
     <Fact>
-    Public Sub J084_ProjectionWithTheMOTCalculationCalculatesTheFees()
+    Public Sub ProjectionWithTheMOTCalculationCalculatesTheFees()
         Dim d As New AttendanceFeeData
         Dim options = {"Enable9600FamilyFeeProjection", "EnableMOTCalculation"}
         Dim before = options.Select(Function(o) AttendanceFeeData.Scalar("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = @p0", o)).ToArray()

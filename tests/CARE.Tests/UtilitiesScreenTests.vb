@@ -327,7 +327,7 @@ Public Class UtilitiesScreenTests
     ''' <summary>J352: the Misc. Format options save as the page shows them, and its attendance entry default 2 is stored as
     ''' txtChildID, which the attendance entry's default cursor then takes.</summary>
     <Fact>
-    Public Sub J352_MiscFormatOptionsSaveAsShownAndSetTheAttendanceEntryDefault()
+    Public Sub MiscFormatOptionsSaveAsShownAndSetTheAttendanceEntryDefault()
         Dim shown As New List(Of String) From {"OptionCategory", "MiscFormat"}
         For Each field As Match In Regex.Matches(Site.GetPage("/Utilities/SystemOption/OptionData?optionCategory=MiscFormat"), "name=""(\w+)"" type=""text"" value=""([^""]*)""")
             shown.AddRange({field.Groups(1).Value, field.Groups(2).Value})
@@ -345,7 +345,7 @@ Public Class UtilitiesScreenTests
     ''' <summary>Issue 93: the 801A income ceiling (801ASMI) is set on the State Report Format page, and the CDD-801A report's
     ''' header prints it over a child of our own scheduled in February 2026.</summary>
     <Fact>
-    Public Sub J352_The801AIncomeCeilingSetOnItsPagePrintsInTheCDD801A()
+    Public Sub The801AIncomeCeilingSetOnItsPagePrintsInTheCDD801A()
         Sql(File.ReadAllText(Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsAData.sql")).Replace("__T__", "R" & TestData.UniqueText().Substring(0, 7)))
         Dim shown = AttendanceFeeScreenTests.FormFields(Site.GetPage("/Utilities/SystemOption/OptionData?optionCategory=StateReportFormat"))
         Dim ceiling = Array.IndexOf(shown, "801ASMI") + 1
