@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The attendance tracking and family fee screens (J076-J085) run over HTTP as a user runs them, each on its own
+''' The attendance tracking and family fee screens run over HTTP as a user runs them, each on its own
 ''' family, child and provider (AttendanceFeeData).
 ''' </summary>
 <Collection("Site")>
@@ -256,7 +256,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains($"{{""id"":{d.ChildID},""name"":""", Site.GetPage(Fill(newLine, "GetFamilyChildren") & "?familyID=" & d.FamilyID))
     End Sub
 
-    ''' <summary>J082: a line entered on the new fee entry form is stored with the payment type the entry names by its code, 05.</summary>
+    ''' <summary>A line entered on the new fee entry form is stored with the payment type the entry names by its code, 05.</summary>
     <Fact>
     Public Sub ANewFeeLineIsStoredWithTheFamilyFeePaymentType()
         Dim d As New AttendanceFeeData
@@ -267,7 +267,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal("05", AttendanceFeeData.Scalar("SELECT t.""PaymentTypeCode"" FROM ""tblFamilyFeeResult"" r JOIN ""tlkpPaymentType"" t ON t.""PaymentTypeID"" = r.""PaymentTypeID"" WHERE r.""FamilyID"" = @p0", d.FamilyID))
     End Sub
 
-    ''' <summary>J082: the fee summary of more families than a page holds links its next page (ShowDetailPage), which lists the rest.</summary>
+    ''' <summary>The fee summary of more families than a page holds links its next page (ShowDetailPage), which lists the rest.</summary>
     <Fact>
     Public Sub TheFeeSummaryLinksItsNextPage()
         Dim specialist = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialist"" (""FirstName"", ""LastName"", ""Active"") VALUES ('Sue', @p0, true) RETURNING ""SpecialistID""", "Pages" & TestData.UniqueText())
@@ -344,7 +344,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains($"<tr class=""summary""><td>{invoice}</td>", Site.GetPage(WebUtility.HtmlDecode(detail)))
     End Sub
 
-    ''' <summary>J080: the receipt lists the family's programs and opens a new invoice for it; an invoice of the receipt takes an
+    ''' <summary>The receipt lists the family's programs and opens a new invoice for it; an invoice of the receipt takes an
     ''' amount applied to it (SaveInvoice) or to its line (SaveDetail), and its receipt line is saved (UpdateInvoice): the invoice
     ''' list shows each applied, and each lowers the family's balance once posted.</summary>
     <Fact>
@@ -380,7 +380,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Contains("""action"":""PrintStatement""", Site.GetPage(Regex.Match(Site.GetPage("/FamilyFee/FamilyFeeHistory"), "action=""([^""]*/PrintAction)""").Groups(1).Value))
     End Sub
 
-    ''' <summary>J083, J156: the history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
+    ''' <summary>The history opens the statement page for a month (ShowCriteriaForm), which prints the family's statement
     ''' of that month (the standard format reads the month from Month and Year), and the other formats' page the fields their layouts read.</summary>
     <Fact>
     Public Sub TheStatementIsPrintedFromItsPageForItsMonth()
@@ -458,7 +458,7 @@ Public Class AttendanceFeeScreenTests
         Assert.Equal(0D, d.Balance())
     End Sub
 
-    ''' <summary>J083: the history offers its Add; a line added asks its transaction type, which the ledger's key requires, and is
+    ''' <summary>The history offers its Add; a line added asks its transaction type, which the ledger's key requires, and is
     ''' stored under it with an invoice of its own (number and date), whose Detail shows the line and whose Void voids it alone.</summary>
     <Fact>
     Public Sub ALineAddedToTheHistoryIsStoredUnderItsTransactionTypeAndInvoice()
@@ -503,7 +503,7 @@ Public Class AttendanceFeeScreenTests
         fields(Array.IndexOf(fields, "Total") + 1) = "90.00"
         Assert.Equal("90.00", Value(Site.Post(Regex.Match(edit, "<form method=""post"" action=""([^""]*)""").Groups(1).Value, fields), "total"))
     End Sub
-    ''' <summary>J084 with the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
+    ''' <summary>With the MOT calculation on (EnableMOTCalculation 1): the family screen's projection runs spCalc_MOT,
     ''' which projects the family's fees (84.00 in March) as the projection without it does, and leaves the fee entry's results.</summary>
     <Fact>
     Public Sub ProjectionWithTheMOTCalculationCalculatesTheFees()

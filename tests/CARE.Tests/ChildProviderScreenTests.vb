@@ -3,7 +3,7 @@ Imports CAREData
 
 ''' <summary>
 ''' The child record, the provider file and the child-care schedule (CaseManagement), driven over HTTP on the shared
-''' started site as a case worker would: each job's screen, its form posted, and the page or row that comes back.
+''' started site as a case worker would: each screen, its form posted, and the page or row that comes back.
 ''' </summary>
 <Collection("Site")>
 Public Class ChildProviderScreenTests
@@ -17,7 +17,7 @@ Public Class ChildProviderScreenTests
         site.Fetch(site.Cookies, "/Authentication/Login", SiteFixture.SignInForm(login, SiteFixture.AdminPassword))
     End Sub
 
-    ''' <summary>J003: a child is added to a family (a missing birth date refused), found by the search and updated (a first
+    ''' <summary>A child is added to a family (a missing birth date refused), found by the search and updated (a first
     ''' enrolment date that is no date refused).</summary>
     <Fact>
     Public Sub ChildIsAddedToAFamilyFoundAndUpdated()
@@ -43,7 +43,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J003: the administrator saves a child's SSN on update (bound with the rights on the object SSN).</summary>
+    ''' <summary>The administrator saves a child's SSN on update (bound with the rights on the object SSN).</summary>
     <Fact>
     Public Sub ChildSSNIsSavedOnUpdate()
         Dim familyID = ChildProviderData.NewFamily()
@@ -53,7 +53,7 @@ Public Class ChildProviderScreenTests
         Assert.Equal("123-45-6789", AttendanceFeeData.Scalar("SELECT ""SSN"" FROM ""tblChild"" WHERE ""ChildID"" = @p0", childID))
     End Sub
 
-    ''' <summary>J062: the log notes' search terms (a text, then the log date's range) list the note they match and not another.</summary>
+    ''' <summary>The log notes' search terms (a text, then the log date's range) list the note they match and not another.</summary>
     <Fact>
     Public Sub LogNotesAreFoundByTextAndByDateRange()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -69,7 +69,7 @@ Public Class ChildProviderScreenTests
         Next
     End Sub
 
-    ''' <summary>J003: a child is deleted with its race, absence and leave of absence.</summary>
+    ''' <summary>A child is deleted with its race, absence and leave of absence.</summary>
     <Fact>
     Public Sub ChildIsDeletedWithItsRaceAbsenceAndLOA()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -81,7 +81,7 @@ Public Class ChildProviderScreenTests
             "(SELECT count(*) FROM ""tblChildAbsence"" WHERE ""ChildID"" = @p0) + (SELECT count(*) FROM ""tlnkChildLOA"" WHERE ""ChildID"" = @p0)", childID)))
     End Sub
 
-    ''' <summary>J003: the child's form checks its SSN against the other children's before it saves, and its tabs look a child's
+    ''' <summary>The child's form checks its SSN against the other children's before it saves, and its tabs look a child's
     ''' name up by the ID typed to go to it.</summary>
     <Fact>
     Public Sub ChildFormChecksTheSSNAndTabsLookTheChildUp()
@@ -94,7 +94,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""Name"":""" & name & " Tester""", Site.GetPage(ChildProviderData.Joined(page, "LookupName") & "?id=" & childID))
     End Sub
 
-    ''' <summary>J005: an immunization is saved by its code from the child's immunization tab.</summary>
+    ''' <summary>An immunization is saved by its code from the child's immunization tab.</summary>
     <Fact>
     Public Sub ImmunizationIsSavedFromTheChildsTab()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()), code = TestData.UniqueText()
@@ -104,7 +104,7 @@ Public Class ChildProviderScreenTests
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlnkChildImmunization"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
-    ''' <summary>J004, J011: a child's page opens its fragments in place: the brothers and sisters to copy its emergency
+    ''' <summary>A child's page opens its fragments in place: the brothers and sisters to copy its emergency
     ''' contacts to, the employers to take a company name from.</summary>
     <Theory>
     <InlineData("Child/EmergencyContactInfo/{0}", "CopyCriteria", "ChildId={0}", "CopyToOtherChildren")>
@@ -115,7 +115,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
     End Sub
 
-    ''' <summary>J012: a child's school Add fills its track and hours lists with the chosen school's (data-fill on the school),
+    ''' <summary>A child's school Add fills its track and hours lists with the chosen school's (data-fill on the school),
     ''' and the row is saved with the ones chosen.</summary>
     <Fact>
     Public Sub ChildSchoolIsSavedWithTheChosenSchoolsTrackAndHours()
@@ -131,7 +131,7 @@ Public Class ChildProviderScreenTests
         Assert.Equal(track & ":" & hours, CStr(AttendanceFeeData.Scalar("SELECT concat(""SchoolTrackID"", ':', ""SchoolHoursID"") FROM ""tlnkChildSchool"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
-    ''' <summary>J008: a program is added on the child's program tab; a notice of action is generated for the child's family from
+    ''' <summary>A program is added on the child's program tab; a notice of action is generated for the child's family from
     ''' the one template of its category.</summary>
     <Fact>
     Public Sub NOAIsGeneratedForTheChildFromTheOnlyTemplateOfItsCategory()
@@ -167,7 +167,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J057: a provider is added (a missing provider type refused), its general and program tabs save, it is found by the search and renamed, and its tabs open.</summary>
+    ''' <summary>A provider is added (a missing provider type refused), its general and program tabs save, it is found by the search and renamed, and its tabs open.</summary>
     <Fact>
     Public Sub ProviderIsAddedAndItsTabsSave()
         Dim name = "Provider " & TestData.UniqueText()
@@ -197,7 +197,7 @@ Public Class ChildProviderScreenTests
         Next
     End Sub
 
-    ''' <summary>J053, J054: a teacher is added to the provider's classroom and edited (a stop date before its start refused), its Monday copied to the week's other weekdays, and the teacher deleted.</summary>
+    ''' <summary>A teacher is added to the provider's classroom and edited (a stop date before its start refused), its Monday copied to the week's other weekdays, and the teacher deleted.</summary>
     <Fact>
     Public Sub TeacherIsAddedToAClassroomAndItsDayCopiedToTheWeek()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -227,7 +227,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(teacher, Site.GetPage(teachers & "List"))
     End Sub
 
-    ''' <summary>J057: a second provider's Tax ID that the first has is flagged by the check its General form names before it saves.</summary>
+    ''' <summary>A second provider's Tax ID that the first has is flagged by the check its General form names before it saves.</summary>
     <Fact>
     Public Sub ProviderTaxIDOfAnotherProviderIsFlaggedBeforeTheSave()
         Dim first = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()), second = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -238,7 +238,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""isDuplicate"":false", PageCalls.CallCheck(Site, page, "/Provider/General/", "CheckForDuplicateTaxID", "TaxID", taxID & "1"))
     End Sub
 
-    ''' <summary>J057: the provider page opens the provider search in place, which finds the provider; the rate book tab saves the
+    ''' <summary>The provider page opens the provider search in place, which finds the provider; the rate book tab saves the
     ''' provider's rate book in place (SaveRateBook); a new schedule's form checks its provider (ValidateProvider) before it saves.</summary>
     <Fact>
     Public Sub ProviderSearchOpensInPlaceAndTheRateBookSavesInPlace()
@@ -261,7 +261,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""pvHasType"":false", PageCalls.CallCheck(Site, add, "/Schedule/Create", "ValidateProvider", "ProviderID", "0"))
     End Sub
 
-    ''' <summary>The provider's tabs call their jobs' actions in place, each form as its tab gives it (J056-J065); its page, the record's history.</summary>
+    ''' <summary>The provider's tabs call their actions in place, each form as its tab gives it; its page, the record's history.</summary>
     <Theory>
     <InlineData("Contact", "CellPhoneContacts", "{""result"":false}")>
     <InlineData("Children", "Children_Detail", "<th>Child</th>")>
@@ -275,7 +275,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains(expected, PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Provider/" & tab & "/" & providerID), part))
     End Sub
 
-    ''' <summary>J053/J054: the classroom opens a teacher's schedule in place; its copy of a day is refused while the
+    ''' <summary>The classroom opens a teacher's schedule in place; its copy of a day is refused while the
     ''' teacher has no day (ValidateCopy), and its weekly hours are those of its days.</summary>
     <Fact>
     Public Sub TeacherScheduleOpensFromTheClassroomWithItsCopyCheck()
@@ -294,7 +294,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""weeklyHours"":6", PageCalls.CallForm(Site, schedule, "updateHours"))
     End Sub
 
-    ''' <summary>J071: a schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
+    ''' <summary>A schedule is made for the child with the provider and shows on the child's schedules tab and the provider's children tab.</summary>
     <Fact>
     Public Sub ScheduleIsMadeForTheChildWithTheProvider()
         Dim familyID = ChildProviderData.NewFamily()
@@ -316,7 +316,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J071: the schedule page opens the schedule search in place, which finds the schedule; it lists its provider's
+    ''' <summary>The schedule page opens the schedule search in place, which finds the schedule; it lists its provider's
     ''' classrooms and generates the child's notice from a template of the category; a new row names its program's fee schedule.</summary>
     <Fact>
     Public Sub ScheduleSearchOpensInPlaceAndThePageListsClassroomsAndGeneratesANotice()
@@ -349,7 +349,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""familyFeeSchedule"":2", PageCalls.CallFill(Site, row, "ProgramFamilyFeeSchedule", "ProgramID", program.ID.ToString()))
     End Sub
 
-    ''' <summary>J071: a new schedule with a provider at its maximum enrollment is flagged by the check its Add form names;
+    ''' <summary>A new schedule with a provider at its maximum enrollment is flagged by the check its Add form names;
     ''' the enrollment page saves its working copy (SaveAllDetail) and comes back to it.</summary>
     <Fact>
     Public Sub ScheduleAtAFullProviderIsFlaggedAndItsRowsSaved()
@@ -365,7 +365,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<h2>Schedule " & scheduleID & ":", PageCalls.CallForm(Site, enrollment, "SaveAllDetail"))
     End Sub
 
-    ''' <summary>J071: a provider given an inactive provider status is flagged in those dates by the check the schedule's
+    ''' <summary>A provider given an inactive provider status is flagged in those dates by the check the schedule's
     ''' Add form names, with its message (the form shows it); a provider without one is not.</summary>
     <Fact>
     Public Sub ScheduleWithAProviderInAnInactiveStatusIsFlagged()
@@ -381,7 +381,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' J072 and the rules its rows rest on: a weekly row added to the schedule's working copy is saved; its rate is
+    ''' The schedule's rows and the rules they rest on: a weekly row added to the schedule's working copy is saved; its rate is
     ''' checked against the regional market rate (RMR) and its days against the provider's hours.
     ''' </summary>
     <Fact>
@@ -476,7 +476,7 @@ Public Class ChildProviderScreenTests
             Assert.Contains("""isValid"":true", Site.GetPage(hours))
             Site.Post("/CaseManagement/Provider/UpdateCharacteristics/" & providerID, "HoursFrom", "01/01/1900 09:00")
             Assert.Contains("""isValid"":false", Site.GetPage(hours))
-            ' J071: the schedule is deleted with its saved row, its working copy and their days.
+            ' The schedule is deleted with its saved row, its working copy and their days.
             Assert.Contains("The schedule record was successfully deleted.", Site.Post("/CaseManagement/Schedule/Delete/" & scheduleID))
             Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0) + " &
                 "(SELECT count(*) FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = @p0) + (SELECT count(*) FROM ""tmpScheduleDetail"" WHERE ""ScheduleID"" = @p0)", scheduleID)))
@@ -495,8 +495,8 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' The sub-screens of the child (J004, J006, J007, J014, J048), the provider (J050, J051, J056, J058, J059, J062, J064, J068) and the
-    ''' schedule (J075): the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
+    ''' The sub-screens of the child, the provider and the
+    ''' schedule: the Add form posted (on the shared templates) adds a row that the parent's tab then lists.
     ''' </summary>
     <Theory>
     <InlineData("/CaseManagement/ChildLOA/Add?parentId={c}", "Child/LOA/{c}", "ChildID={c}|StartDate=01/01/2027|StopDate=01/10/2027|Memo={u}")>
@@ -538,7 +538,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains(If(fields.Contains("{d}"), digits, unique), Site.GetPage("/CaseManagement/" & fill(tab)))
     End Sub
 
-    ''' <summary>J002's check: best-interest absence days are counted in the fiscal year against the maximum option.</summary>
+    ''' <summary>Best-interest absence days are counted in the fiscal year against the maximum option.</summary>
     <Fact>
     Public Sub AbsenceValidationCountsBestInterestDaysAgainstTheMaximum()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -570,7 +570,7 @@ Public Class ChildProviderScreenTests
             End Sub)
     End Sub
 
-    ''' <summary>J063's checks: paid non-operational days in the projection year beyond the maximum are refused by date, and a
+    ''' <summary>Paid non-operational days in the projection year beyond the maximum are refused by date, and a
     ''' paid day on the Add form (ValidateNonOpDays, before it saves), an unpaid one not; the Add form saves a range of days.</summary>
     <Fact>
     Public Sub NonOperationalDaysBeyondTheLimitAreRefused()
@@ -595,7 +595,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("11/2/2027</td><td></td><td></td><td>Closed", Site.GetPage("/CaseManagement/ProviderNonOperationalDay/NonOpDaysListContent?parentId=" & providerID))
     End Sub
 
-    ''' <summary>J063: the federal holidays copied to the provider are found by their dates as its full list shows them; the
+    ''' <summary>The federal holidays copied to the provider are found by their dates as its full list shows them; the
     ''' holiday selector that the tab opens in place shows another year's holidays.</summary>
     <Fact>
     Public Sub CopiedFederalHolidaysAreFoundByTheirDates()
@@ -617,7 +617,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("12/25/2029", Site.GetPage(screen & "NonOpDaysListContentBySearchQuery?parentId=" & providerID & "&query=12/01/2029,12/31/2029"))
     End Sub
 
-    ''' <summary>J058: the provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>
+    ''' <summary>The provider's direct-deposit notifications, one line a notice with the total of its lines.</summary>
     <Fact>
     Public Sub DirectDepositNotificationsAreSummedByNotice()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -645,7 +645,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""MaxProvider"":0", Site.GetPage(String.Format(check, first)))
     End Sub
 
-    ''' <summary>J009: the program of the schedule's regular rows is changed on the child's program tab (none refused), and made the child's default.</summary>
+    ''' <summary>The program of the schedule's regular rows is changed on the child's program tab (none refused), and made the child's default.</summary>
     <Fact>
     Public Sub ScheduleRowsProgramIsChangedAndMadeTheChildsDefault()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -672,7 +672,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J015: the child is transferred to another family; its transfer tab lists the move.</summary>
+    ''' <summary>The child is transferred to another family; its transfer tab lists the move.</summary>
     <Fact>
     Public Sub ChildIsTransferredToAnotherFamily()
         Dim familyID = ChildProviderData.NewFamily()
@@ -686,7 +686,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J052: a classroom's log note is added (a missing date refused), listed, edited and deleted.</summary>
+    ''' <summary>A classroom's log note is added (a missing date refused), listed, edited and deleted.</summary>
     <Fact>
     Public Sub ClassroomLogNoteIsAddedEditedAndDeleted()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -711,7 +711,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(note, Site.GetPage(notes & "List"))
     End Sub
 
-    ''' <summary>J059: a GAIN number added on the provider's GAIN screen is changed and deleted there.</summary>
+    ''' <summary>A GAIN number added on the provider's GAIN screen is changed and deleted there.</summary>
     <Fact>
     Public Sub GAINNumberIsChangedAndDeleted()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -724,7 +724,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(number, Site.GetPage(tab))
     End Sub
 
-    ''' <summary>J060: a garnishment is added (shown as a percentage), changed to an amount, and its list counts what its
+    ''' <summary>A garnishment is added (shown as a percentage), changed to an amount, and its list counts what its
     ''' ledger lines have paid the payee.</summary>
     <Fact>
     Public Sub GarnishmentIsAddedChangedAndCountsWhatItDeducted()
@@ -746,7 +746,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains("<td>500.0000</td><td>25.0000</td>", Site.GetPage("/CaseManagement/Provider/Garnishments/" & providerID))
     End Sub
 
-    ''' <summary>J057: a provider that a garnishment pays to is deleted, and the garnishment that paid it goes with it.</summary>
+    ''' <summary>A provider that a garnishment pays to is deleted, and the garnishment that paid it goes with it.</summary>
     <Fact>
     Public Sub DeletedProviderTakesTheGarnishmentsPayingItAlong()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -758,7 +758,7 @@ Public Class ChildProviderScreenTests
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderGarnishment"" WHERE ""ProviderID"" = {providerID}")))
     End Sub
 
-    ''' <summary>J057: a provider is deleted with its GAIN number, contact and log note; a provider with a schedule is refused.</summary>
+    ''' <summary>A provider is deleted with its GAIN number, contact and log note; a provider with a schedule is refused.</summary>
     <Fact>
     Public Sub ProviderIsDeletedWithItsOwnRowsAndRefusedWithASchedule()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -777,7 +777,7 @@ Public Class ChildProviderScreenTests
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblProvider"" WHERE ""ProviderID"" = @p0", busy)))
     End Sub
 
-    ''' <summary>J061: a provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
+    ''' <summary>A provider document is uploaded (multipart, as its Add form sends it), its file served, changed (the file
     ''' kept), found by the search and deleted.</summary>
     <Fact>
     Public Sub ProviderDocumentIsUploadedServedFoundAndDeleted()
@@ -801,7 +801,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain("April license", Site.GetPage("/CaseManagement/Provider/Documents/" & providerID))
     End Sub
 
-    ''' <summary>J065: an RMR payment alert added for a child at the provider lists for them, and by the dates it spans.</summary>
+    ''' <summary>An RMR payment alert added for a child at the provider lists for them, and by the dates it spans.</summary>
     <Fact>
     Public Sub RMRPaymentAlertIsAddedAndListedByItsDates()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -816,7 +816,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(text, Site.GetPage(path & "ListContentBySearchDates?" & who & "&startDate=02/01/2027&stopDate=02/28/2027"))
     End Sub
 
-    ''' <summary>J066, J055: a provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
+    ''' <summary>A provider reminder is added from its Add form (a missing specialist refused) and changed; a task given to
     ''' it on the selector its Edit page links answers the reminder's completion date, and is marked complete from that page.</summary>
     <Fact>
     Public Sub ProviderReminderIsAddedChangedAndGivenATask()
@@ -857,7 +857,7 @@ Public Class ChildProviderScreenTests
         End Using
     End Sub
 
-    ''' <summary>J067: opening Add makes the provider's request for documentation; its template and notes are saved, a required
+    ''' <summary>Opening Add makes the provider's request for documentation; its template and notes are saved, a required
     ''' document assigned, and FindTemplate tells its template a letter.</summary>
     <Fact>
     Public Sub RequestForDocumentationIsMadeWithItsTemplateAndDocument()
@@ -884,7 +884,7 @@ Public Class ChildProviderScreenTests
     End Sub
 
     ''' <summary>
-    ''' J072/J071 with their options on: a weekly row whose hours overlap another's on a shared day is refused; the schedule's
+    ''' The schedule's rows with their options on: a weekly row whose hours overlap another's on a shared day is refused; the schedule's
     ''' page tells of the age bracket the child enters before its stop date; its update takes its rows' rates from the rate book.
     ''' </summary>
     <Fact>
@@ -951,7 +951,7 @@ Public Class ChildProviderScreenTests
                                              ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
     End Function
 
-    ''' <summary>Issue 84 case 5: the schedule's Save all asks the family need and the provider hours checks only where their
+    ''' <summary>The schedule's Save all asks the family need and the provider hours checks only where their
     ''' options (ValidateScheduleWithFamilyNeed, ValidateScheduleWithProviderHours) are on.</summary>
     <Fact>
     Public Sub SaveAllAsksTheFamilyNeedAndProviderHoursChecksWhereTheirOptionsAreOn()
@@ -963,7 +963,7 @@ Public Class ChildProviderScreenTests
         ChildProviderData.WithOption("ValidateScheduleWithProviderHours", "1", Sub() Assert.Contains("ValidateProviderHours", saveAll()))
     End Sub
 
-    ''' <summary>Issue 84 case 6: a new child of a family with a case number starts with it where DefaultCaseNumber (with or
+    ''' <summary>A new child of a family with a case number starts with it where DefaultCaseNumber (with or
     ''' without ChildGetsFamilyCaseNumber) is on, and empty under the seeded options.</summary>
     <Fact>
     Public Sub NewChildStartsWithTheFamilysCaseNumberWhereTheOptionSaysSo()
@@ -980,7 +980,7 @@ Public Class ChildProviderScreenTests
                                                                End Sub)
     End Sub
 
-    ''' <summary>J072: the enrollment page opens the choice of a regular or a variable row in place; a new row's rate fields fill
+    ''' <summary>The enrollment page opens the choice of a regular or a variable row in place; a new row's rate fields fill
     ''' from its rate book row's rates for the rate type and ages (RateBookDetailRate).</summary>
     <Fact>
     Public Sub EnrollmentOpensTheRowChoiceAndANewRowFillsItsRateBookRates()
@@ -1011,7 +1011,7 @@ Public Class ChildProviderScreenTests
         Assert.Matches("<input [^>]*data-key=""PartTimeRate""[^>]*name=""PartTimeRate""", row)
     End Sub
 
-    ''' <summary>J069/J070: a schedule compliance record is refused without a specialist, added, given a task on its task
+    ''' <summary>A schedule compliance record is refused without a specialist, added, given a task on its task
     ''' selector, changed (a record with a task), its task marked complete, and deleted.</summary>
     <Fact>
     Public Sub ScheduleComplianceIsAddedGivenATaskCompletedAndDeleted()
@@ -1041,7 +1041,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(screen & "Edit/" & id & "?", Site.GetPage(tab))
     End Sub
 
-    ''' <summary>J073: a schedule's fixed fee is refused without a description, added, listed, changed and deleted.</summary>
+    ''' <summary>A schedule's fixed fee is refused without a description, added, listed, changed and deleted.</summary>
     <Fact>
     Public Sub ScheduleFixedFeeIsAddedChangedAndDeleted()
         Dim scheduleID = NewScheduleOfANewChild(), name = "Fee " & TestData.UniqueText()
@@ -1058,7 +1058,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(name, Site.GetPage(tab))
     End Sub
 
-    ''' <summary>J074: a schedule's certificate is refused while the schedule is not effective on its date, added, shown,
+    ''' <summary>A schedule's certificate is refused while the schedule is not effective on its date, added, shown,
     ''' given a required document, changed and deleted; the template and effective-date lookups answer.</summary>
     <Fact>
     Public Sub ScheduleCertificateIsAddedGivenADocumentChangedAndDeleted()
@@ -1087,7 +1087,7 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(note, Site.GetPage(tab))
     End Sub
 
-    ''' <summary>J075: the other rates tab lists the agency's other rate descriptions in place (DescriptionList).</summary>
+    ''' <summary>The other rates tab lists the agency's other rate descriptions in place (DescriptionList).</summary>
     <Fact>
     Public Sub OtherRatesTabListsTheDescriptionsInPlace()
         Dim description As New OtherRateDescription With {.Name = "Rate " & TestData.UniqueText()}

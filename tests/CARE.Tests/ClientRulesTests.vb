@@ -64,9 +64,9 @@ Public Class ClientRulesTests
         Assert.Equal("Copied 2 notes.", Outcome(200, "application/json", "{""result"":true,""message"":""Copied 2 notes.""}"))
         Assert.Equal("Not done.", Outcome(200, "application/json", "{""success"":false}"))
         Assert.Equal("detailID: 7", Outcome(200, "application/json", "{""detailID"":7}"))
-        ' J326: the template search's answer lists the templates found.
+        ' The template search's answer lists the templates found.
         Assert.Equal("id: 3, name: North" & vbLf & "id: 1, name: North East", Outcome(200, "application/json", "{""data"":[{""id"":3,""name"":""North""},{""id"":1,""name"":""North East""}]}"))
-        ' J312: the inactive date's update answers its book's description choices, which are no message.
+        ' The inactive date's update answers its book's description choices, which are no message.
         Assert.Equal("Done.", Outcome(200, "text/html", "<option value=""""></option><option isInactive=True InactiveDate= 6/30/2036 value=4>Infant care</option>"))
         Assert.Equal("The action failed: Input string was not in a correct format.", Outcome(500, "text/html", "<html><title>Input string was not in a correct format.</title></html>"))
     End Sub

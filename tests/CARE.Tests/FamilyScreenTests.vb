@@ -47,7 +47,7 @@ Public Class FamilyScreenTests
         Assert.Contains("value=""Anne""", Site.GetPage("/CaseManagement/Family/Show/" & id))
     End Sub
 
-    ''' <summary>J023: a family is deleted with its contact, case note and child; a family with a fee in the ledger is refused.</summary>
+    ''' <summary>A family is deleted with its contact, case note and child; a family with a fee in the ledger is refused.</summary>
     <Fact>
     Public Sub FamilyIsDeletedWithItsOwnRowsAndRefusedWithAFee()
         Sql("INSERT INTO ""tlkpCommunicationType"" (""CommTypeID"", ""CommType"") VALUES (1, 'Work phone') ON CONFLICT DO NOTHING")
@@ -81,7 +81,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain("<h2>Family ", refused)
     End Sub
 
-    ''' <summary>J023: the family's form checks its SSN against the providers' tax IDs before it saves; its pages look a family's
+    ''' <summary>The family's form checks its SSN against the providers' tax IDs before it saves; its pages look a family's
     ''' name up by its ID, open its application forms and fee projection in place and check the cert dates' compliance task.</summary>
     <Fact>
     Public Sub FamilyPagesCheckTheSSNAndOpenTheirFormsInPlace()
@@ -99,7 +99,7 @@ Public Class FamilyScreenTests
         Assert.Contains("""isValid"":true", Site.GetPage(ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/CaseInformation/" & id), "ValidateCreateComplianceTaskOnCertDateChange")))
     End Sub
 
-    ''' <summary>J033: the need status tab tells whether the primary parent has a need status.</summary>
+    ''' <summary>The need status tab tells whether the primary parent has a need status.</summary>
     <Fact>
     Public Sub NeedStatusTabTellsWhetherThePrimaryParentHasOne()
         Dim id = AddFamily("Need" & TestData.UniqueText())
@@ -240,7 +240,7 @@ Public Class FamilyScreenTests
         Assert.Equal(1L, CLng(Sql("SELECT count(*) FROM ""tblAuditLog"" WHERE ""FamilyID"" = " & id & " AND ""AuditLogDetail"" LIKE 'ID=" & copyID & ";%'")))
     End Sub
 
-    ''' <summary>J035: a notice with a child, a schedule, a required document and an ST1-09 referral is deleted with them, and so is its copy.</summary>
+    ''' <summary>A notice with a child, a schedule, a required document and an ST1-09 referral is deleted with them, and so is its copy.</summary>
     <Fact>
     Public Sub NoticeIsDeletedWithItsChildrenSchedulesDocumentsAndReferral()
         Dim id = AddFamily("Noa" & TestData.UniqueText())
@@ -263,7 +263,7 @@ Public Class FamilyScreenTests
                                                     Select(Function(t) String.Format(left, t, noaID, copyID))))))
     End Sub
 
-    ''' <summary>J035: the notice Add page's Back to the list opens the family's notices (the list named no family and answered 500).</summary>
+    ''' <summary>The notice Add page's Back to the list opens the family's notices (the list named no family and answered 500).</summary>
     <Fact>
     Public Sub NoticeAddPageLeadsBackToTheFamilysNotices()
         Dim id = AddFamily("Back" & TestData.UniqueText())
@@ -272,7 +272,7 @@ Public Class FamilyScreenTests
         Assert.Contains("Back list", Site.GetPage(Net.WebUtility.HtmlDecode(back)))
     End Sub
 
-    ''' <summary>Issue 84 case 4: with ProgramSource 2 (the schedules) the family dashboard shows a child's current program from
+    ''' <summary>With ProgramSource 2 (the schedules) the family dashboard shows a child's current program from
     ''' its schedule that has no stop date.</summary>
     <Fact>
     Public Sub TheDashboardTakesTheProgramOfAnOpenEndedSchedule()
@@ -281,7 +281,7 @@ Public Class FamilyScreenTests
             Sub() Assert.Contains("<td>" & c.Program & "</td><td>T" & c.Tag & "</td>", Site.GetPage("/CaseManagement/Family/Dashboard/" & c.Family)))
     End Sub
 
-    ''' <summary>J049: the dashboard's family search offers the options its controller reads; limited to the user's own
+    ''' <summary>The dashboard's family search offers the options its controller reads; limited to the user's own
     ''' families it finds none of a family with no specialist, and with the limit unchecked (kept as the user's preference) it does.</summary>
     <Fact>
     Public Sub DashboardSearchOffersItsOptionsAndFindsBeyondTheUsersOwnFamilies()
@@ -301,7 +301,7 @@ Public Class FamilyScreenTests
         End Try
     End Sub
 
-    ''' <summary>J049: the dashboard opens the imports in place: an E-List file whose family is in CARE is flagged by
+    ''' <summary>The dashboard opens the imports in place: an E-List file whose family is in CARE is flagged by
     ''' the import's check, one of a new family imported; the CARE records export returns the families. Its search results' next
     ''' page and a family's details open in place; a report's page adds it to the favorites, which the dashboard removes.</summary>
     <Fact>
@@ -334,7 +334,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain("Evening/Weekend Schedules", PageCalls.CallForm(Site, favorites, "/CaseManagement/RemoveFavorite/Evening/Weekend"))
     End Sub
 
-    ''' <summary>J035/J034: a notice's page offers its schedules (by the notice's type) and the action form of each action it is
+    ''' <summary>A notice's page offers its schedules (by the notice's type) and the action form of each action it is
     ''' checked for (its type, the agency's format); the TALREVAN Referral form leads to the notice's ST1-09 referrals, one added.</summary>
     <Fact>
     Public Sub NoticePageOffersItsSchedulesActionFormsAndReferrals()
@@ -448,7 +448,7 @@ Public Class FamilyScreenTests
             Dim parts = printTab.Split("|"c), page = Site.GetPage("/CaseManagement/Family/" & parts(0) & "/" & id)
             Assert.Contains("action=""/Reports/" & parts(1) & """", page)
             Assert.Contains("name=""FamilyID"" type=""hidden"" value=""" & id & """", page)
-            ' J023: the application forms opened in place carry the rules their actions set (an effective date that is a date).
+            ' The application forms opened in place carry the rules their actions set (an effective date that is a date).
             If {"MELRATIA9600", "EssentialWorkerApplication"}.Contains(parts(0)) Then Assert.Contains("&quot;Kind&quot;:&quot;ValidateDate&quot;,&quot;Field&quot;:&quot;EffectiveDate&quot;", Regex.Match(page, "<form [^>]*>").Value)
         Next
         ' The 9600 application opened on the family's page links its queue page.
@@ -513,7 +513,7 @@ Public Class FamilyScreenTests
         Assert.Contains("Test plan", tab)
         Assert.Equal(0L, CLng(Sql("SELECT count(*) FROM ""tblFamilyPaymentPlanQueue"" WHERE ""FamilyID"" = " & id)))
         Dim plan = Sql("SELECT ""PaymentPlanID"" FROM ""tblFamilyPaymentPlan"" WHERE ""FamilyID"" = " & id).ToString()
-        ' J036: the tab fills the invoices of the plan typed into its Plan field (RequeryPaymentPlanDetail): its payments' invoices.
+        ' The tab fills the invoices of the plan typed into its Plan field (RequeryPaymentPlanDetail): its payments' invoices.
         Dim payment = Sql("SELECT min(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & id & " AND ""InvoiceID"" <> " & invoice).ToString()
         Assert.Contains("""InvoiceID"":" & payment & ",", PageCalls.CallFill(Site, tab, "RequeryPaymentPlanDetail", "PaymentPlanID", plan))
         Assert.Contains("""result"":true", Site.Post("/CaseManagement/FamilyPaymentPlan/Delete/" & plan & "?parentId=" & id))
@@ -536,7 +536,7 @@ Public Class FamilyScreenTests
         Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "01/01/2026", "StopDate", "06/30/2026")
         Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "07/01/2026")
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post(path, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "03/01/2026"))
-        ' J025: the second period is refused with the rule's message when an Edit makes it overlap the first.
+        ' The second period is refused with the rule's message when an Edit makes it overlap the first.
         Dim later = Sql("SELECT ""FamilyEligibilityID"" FROM ""tlnkFamilyEligibility"" WHERE ""StopDate"" IS NULL AND ""FamilyID"" = " & id).ToString()
         Assert.Contains("The family has already been assigned this eligibility.", Site.Post("/CaseManagement/Family/" & id & "/Eligibility/Update/" & later, "FamilyID", id.ToString(), "EligibilityID", eligibility.ToString(), "StartDate", "06/01/2026"))
     End Sub
@@ -560,7 +560,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain(text, Site.GetPage("/CaseManagement/Family/Reminders/" & id))
     End Sub
 
-    ''' <summary>J038: the reminder's Compliance Entry box sends one value (its page's script leaves out the box's hidden
+    ''' <summary>The reminder's Compliance Entry box sends one value (its page's script leaves out the box's hidden
     ''' false while it is ticked), so a reminder is saved with the box ticked and with it clear.</summary>
     <Fact>
     Public Sub ReminderIsSavedWithItsComplianceEntryTickedAndClear()
@@ -574,7 +574,7 @@ Public Class FamilyScreenTests
         Assert.Equal("true false", Sql("SELECT string_agg(""ComplianceEntry""::text, ' ' ORDER BY ""FamilyReminderID"") FROM ""tlnkFamilyReminder"" WHERE ""FamilyID"" = " & id))
     End Sub
 
-    ''' <summary>J038/J021: a compliance entry reminder added from its form is refused a later save until its compliance tasks are
+    ''' <summary>A compliance entry reminder added from its form is refused a later save until its compliance tasks are
     ''' chosen on its page (TaskSelector, saved by UpdateTasks); its page then links its task list and marks a task complete.</summary>
     <Fact>
     Public Sub ReminderTasksAreChosenOnItsPageListedAndMarkedComplete()
@@ -591,7 +591,7 @@ Public Class FamilyScreenTests
         Assert.Contains("""completionDate"":""" & Date.Today.ToString("d") & """", PageCalls.CallForm(Site, page, "/Tasks/MarkComplete", "familyComplianceTaskID", Regex.Match(page, "<option value=""(\d+)"">Task ").Groups(1).Value))
     End Sub
 
-    ''' <summary>Issue 87: the case information's primary specialist list offers every specialist, and only the primary one once the
+    ''' <summary>The case information's primary specialist list offers every specialist, and only the primary one once the
     ''' family has two (UpdateCaseInformation then changes none).</summary>
     <Fact>
     Public Sub CaseInformationLocksThePrimarySpecialistOfAFamilyOfTwo()
@@ -606,7 +606,7 @@ Public Class FamilyScreenTests
         Assert.DoesNotContain("value=""" & specs(1) & """", locked)
     End Sub
 
-    ''' <summary>J046: an inactive specialist that a family has is flagged by the check the specialist's Add form names;
+    ''' <summary>An inactive specialist that a family has is flagged by the check the specialist's Add form names;
     ''' the Specialists tab lists the family's inactive specialists in place and tells its primary specialist.</summary>
     <Fact>
     Public Sub InactiveSpecialistIsFlaggedAndListedByStatus()
@@ -621,7 +621,7 @@ Public Class FamilyScreenTests
         Assert.Contains("""SpecialistID"":" & spec & ",", PageCalls.CallForm(Site, tab, "FamilyPrimarySpecialist"))
     End Sub
 
-    ''' <summary>J045: a need's new schedule of an effective date that the need has is flagged by the check its Save names; its
+    ''' <summary>A need's new schedule of an effective date that the need has is flagged by the check its Save names; its
     ''' Another line brings a second line's fields with the form's new count of lines, and the Save keeps both lines.</summary>
     <Fact>
     Public Sub NeedScheduleOfATakenEffectiveDateIsFlagged()
@@ -666,7 +666,7 @@ Public Class FamilyScreenTests
         Assert.Contains("HF2," & id & "," & eligibility, file)
     End Sub
 
-    ''' <summary>J049: the file that the CARE records export gives (a division's families) is imported on the same form: the
+    ''' <summary>The file that the CARE records export gives (a division's families) is imported on the same form: the
     ''' file names no division, so its family comes in the importing user's.</summary>
     <Fact>
     Public Sub CareRecordsExportedAreImportedInTheUsersDivision()
@@ -1130,7 +1130,7 @@ Public Class FamilyScreenTests
         Return Net.WebUtility.HtmlDecode(Regex.Match(page, "<form [^>]*action=""([^""]*" & Regex.Escape(part) & "[^""]*)""").Groups(1).Value)
     End Function
 
-    ''' <summary>J022: the contacts tab tells whether the family has a cell phone contact (contact type code 06, seeded).</summary>
+    ''' <summary>The contacts tab tells whether the family has a cell phone contact (contact type code 06, seeded).</summary>
     <Fact>
     Public Sub ContactsTabTellsWhetherTheFamilyHasACellPhoneContact()
         Dim id = AddFamily("Cell" & TestData.UniqueText())
@@ -1141,7 +1141,7 @@ Public Class FamilyScreenTests
         Assert.Contains("""result"":true", PageCalls.CallForm(Site, tab, "FamilyContact/CellPhoneContacts"))
     End Sub
 
-    ''' <summary>J027/J040: the need status tab adds an employment and a school for a need status of the secondary parent: each
+    ''' <summary>The need status tab adds an employment and a school for a need status of the secondary parent: each
     ''' saved under the need status, for that parent, from the given start date.</summary>
     <Fact>
     Public Sub EmploymentAndSchoolAreAddedForANeedStatus()

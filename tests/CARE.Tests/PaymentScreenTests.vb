@@ -4,7 +4,7 @@ Imports CAREData
 Imports CAREData.ModelValidation
 
 ''' <summary>
-''' The provider payment screens (J086-J090) over HTTP as the administrator, each on its own case: a family in the
+''' The provider payment screens over HTTP as the administrator, each on its own case: a family in the
 ''' seeded division, a child aged three, a provider, a program and a schedule from 1 October 2026 paying 50 a day full
 ''' time (30 part time) with a family co-payment of 5 (3), eight hours a day on weekdays; an RMR of 45 a full-time day;
 ''' three days of attendance (8, 8 and 3 hours); a fixed payment of 100 a month from September 2026.
@@ -55,7 +55,7 @@ Public Class PaymentScreenTests
         Assert.Contains("""result"":true", Site.Fetch(Site.Cookies, Area & "ProviderPaymentEntry/ClearAttendance", $"ChildID={c.Child}&ProviderID={c.Provider}&{dates}"))
     End Sub
 
-    ''' <summary>J088: where recorded attendance stands, Pay from is filled with 3, which the page offers, and the payment is calculated from that attendance.</summary>
+    ''' <summary>Where recorded attendance stands, Pay from is filled with 3, which the page offers, and the payment is calculated from that attendance.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryPaysFromRecordedAttendanceWhereItStands()
         Dim c = PaymentCase.Create()
@@ -66,7 +66,7 @@ Public Class PaymentScreenTests
         Assert.Contains("<td class=""units"">3.0000</td><td class=""total"">120.00</td>", Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026"))
     End Sub
 
-    ''' <summary>J088: the entry page's Clear form posts, empties the user's calculated lines and returns to the page's view.</summary>
+    ''' <summary>The entry page's Clear form posts, empties the user's calculated lines and returns to the page's view.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryClearEmptiesTheCalculatedLines()
         Dim c = PaymentCase.Create()
@@ -77,7 +77,7 @@ Public Class PaymentScreenTests
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblTimeSheetResult"" WHERE ""ChildID"" = {c.Child}")))
     End Sub
 
-    ''' <summary>J088: the waived/delinquent fee form takes the payment type coded WF and its post saves the fee.</summary>
+    ''' <summary>The waived/delinquent fee form takes the payment type coded WF and its post saves the fee.</summary>
     <Fact>
     Public Sub WaivedDelinquentFeeIsSavedUnderThePaymentTypeWF()
         Dim c = PaymentCase.Create()
@@ -90,7 +90,7 @@ Public Class PaymentScreenTests
         Assert.Equal(1L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentWaivedDelinquentFee"" WHERE ""ChildID"" = {c.Child} AND ""ProviderID"" = {c.Provider}")))
     End Sub
 
-    ''' <summary>J088: the child absences page, opened from the entry page, posts for the child's absence days in the period.</summary>
+    ''' <summary>The child absences page, opened from the entry page, posts for the child's absence days in the period.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryChildAbsencesCountsTheAbsenceDays()
         Dim c = PaymentCase.Create()
@@ -99,7 +99,7 @@ Public Class PaymentScreenTests
         Assert.Contains("""count"":3", PageCalls.CallForm(Site, absences, "GetChildAbsenceCount"))
     End Sub
 
-    ''' <summary>J088: a new payment line opens in place (a fragment) with its rules, and its save is checked against the RMR.</summary>
+    ''' <summary>A new payment line opens in place (a fragment) with its rules, and its save is checked against the RMR.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryOpensANewLineInPlaceWithItsRulesAndTheRMRCheck()
         Dim c = PaymentCase.Create()
@@ -125,7 +125,7 @@ Public Class PaymentScreenTests
         Assert.Contains("""RMRMsg"":""The ", answer)
     End Sub
 
-    ''' <summary>J088: where no RMR multiplier is in force for the period (none set up before it), a new line's RMR check takes the
+    ''' <summary>Where no RMR multiplier is in force for the period (none set up before it), a new line's RMR check takes the
     ''' multiplier as 1 and passes a rate within the RMR, and the line is saved.</summary>
     <Fact>
     Public Sub ProviderPaymentEntrySavesANewLineWhereNoRMRMultiplierIsInForce()
@@ -160,7 +160,7 @@ Public Class PaymentScreenTests
         Assert.Contains("""duplicatePymnt"":1", Site.Fetch(Site.Cookies, Area & "FixedPaymentEntry/CheckDuplicatePayment", entry))
     End Sub
 
-    ''' <summary>J087: the date inputs carry the ids that the date rules name, and the child's division is checked before a calculation.</summary>
+    ''' <summary>The date inputs carry the ids that the date rules name, and the child's division is checked before a calculation.</summary>
     <Fact>
     Public Sub FixedPaymentEntryDatesMeetTheirRulesAndTheDivisionIsChecked()
         Dim c = PaymentCase.Create()
@@ -212,7 +212,7 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
-    ''' <summary>J090: the queue's items held by their queue IDs; held and released as filtered (HoldAll), a line deleted from the
+    ''' <summary>The queue's items held by their queue IDs; held and released as filtered (HoldAll), a line deleted from the
     ''' list (DeleteDetail), the pre-voucher print format told, and the specialists listed for the criteria.</summary>
     <Fact>
     Public Sub QueueHoldsTheSelectedItems()
@@ -274,7 +274,7 @@ Public Class PaymentScreenTests
         Assert.Equal(2, CountOf(Site.GetPage(Area & "ProviderPaymentHistory/ShowSummary?" & criteria.Replace("Void=0", "Void=1")), "class=""voucher-row"""))
     End Sub
 
-    ''' <summary>J089: the search opens in place (a fragment), and the batch list is filled from the batch numbers.</summary>
+    ''' <summary>The search opens in place (a fragment), and the batch list is filled from the batch numbers.</summary>
     <Fact>
     Public Sub HistorySearchOpensInPlaceAndListsTheBatches()
         Dim c = PaymentCase.Create()
@@ -291,7 +291,7 @@ Public Class PaymentScreenTests
         Assert.Contains($"""{c.Batch}"":""{c.Batch}""", Site.GetPage(Attribute(page, "data-fill=""([^""]*BatchNumberList)""") & "?dataSource=1"))
     End Sub
 
-    ''' <summary>J089: the funding source transfer lists the payments that the history's criteria find, and its form
+    ''' <summary>The funding source transfer lists the payments that the history's criteria find, and its form
     ''' (TransferFundingSource, with those criteria) moves them from their program to another.</summary>
     <Fact>
     Public Sub FundingSourceTransferMovesTheListedPaymentsToAnotherProgram()
@@ -365,7 +365,7 @@ Public Class PaymentScreenTests
         Site.Post(Area & "CheckRegister/Void", "CheckID", check.ToString(), "dataSource", "1")
         Assert.Contains("<td>Yes</td><td>Yes</td><td>1,080.00</td>", Site.GetPage(Area & list))
 
-        ' J089: the history's check printing is refused a starting number already used in the account (the option on).
+        ' The history's check printing is refused a starting number already used in the account (the option on).
         PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'PreventCheckNumberReuse'")
         Try
             Dim print = Site.GetPage(Area & "ProviderPaymentHistory/PrintCheck")
@@ -375,12 +375,12 @@ Public Class PaymentScreenTests
             PaymentCase.Scalar("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'PreventCheckNumberReuse'")
         End Try
 
-        ' J086: the check is deleted from the register's list.
+        ' The check is deleted from the register's list.
         Assert.Contains("""result"":true", PageCalls.CallForm(Site, Site.GetPage(Area & list), "CheckRegister/DeleteDetail"))
         Assert.DoesNotContain($"<td>{number}</td>", Site.GetPage(Area & list))
     End Sub
 
-    ''' <summary>J089: with DirectDepositExportFormat 2 the direct deposit export is the ACH file: 94-character records in
+    ''' <summary>With DirectDepositExportFormat 2 the direct deposit export is the ACH file: 94-character records in
     ''' blocks of ten, the provider's account credited with the voucher (1,080.00), and the batch's and file's totals.</summary>
     <Fact>
     Public Sub DirectDepositExportInTheACHLayoutCreditsTheProvidersAccount()
@@ -409,7 +409,7 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
-    ''' <summary>Issue 86 case 3: payment entry offers a new payment line only to a user whose group may add payment entries.</summary>
+    ''' <summary>Payment entry offers a new payment line only to a user whose group may add payment entries.</summary>
     <Fact>
     Public Sub PaymentEntryOffersANewLineOnlyToAUserWhoMayAdd()
         Dim users As New UtilitiesScreenTests(Site)
@@ -422,7 +422,7 @@ Public Class PaymentScreenTests
         Assert.DoesNotContain(newLine, Site.Fetch(session, Area & "ProviderPaymentEntry?PPEntryView=1", Nothing))
     End Sub
 
-    ''' <summary>Issue 84 case 1: with PreventChangesPostPaymentSubmit on, a schedule whose payments were posted keeps its stop date
+    ''' <summary>With PreventChangesPostPaymentSubmit on, a schedule whose payments were posted keeps its stop date
     ''' after them, as one with queued payments does.</summary>
     <Fact>
     Public Sub PostedPaymentsHoldTheSchedulesStopDate()
@@ -435,7 +435,7 @@ Public Class PaymentScreenTests
         Assert.Equal(DBNull.Value, PaymentCase.Scalar($"SELECT ""StopDate"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = {c.Schedule}"))
     End Sub
 
-    ''' <summary>Issue 84 case 3: with SyncScheduleRateBook on, a schedule whose rate-book rate (60 a day) is above the RMR (45) is
+    ''' <summary>With SyncScheduleRateBook on, a schedule whose rate-book rate (60 a day) is above the RMR (45) is
     ''' not saved, and its rows keep their rate.</summary>
     <Fact>
     Public Sub TheRateBookSyncRefusesARateAboveTheRMR()
@@ -451,7 +451,7 @@ Public Class PaymentScreenTests
         Assert.Equal(50D, CDec(PaymentCase.Scalar($"SELECT ""FullTimeRate"" FROM ""tblScheduleDetail"" WHERE ""ScheduleID"" = {c.Schedule}")))
     End Sub
 
-    ''' <summary>Issue 90 case 2 (J088): the several children's payment lines (ShowDetail_Multiple, which sets no HasEditRights) offer Edit.</summary>
+    ''' <summary>The several children's payment lines (ShowDetail_Multiple, which sets no HasEditRights) offer Edit.</summary>
     <Fact>
     Public Sub SeveralChildrensPaymentLinesOfferEdit()
         Dim c = PaymentCase.Create()

@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The Setup screens (jobs J244-J338) over HTTP on the started site, as a user goes through them: the
+''' The Setup screens over HTTP on the started site, as a user goes through them: the
 ''' screen's Add form (the shared templates) is filled and posted, the new row shows in the screen's list,
 ''' its Edit form changes it and Delete removes it.
 ''' </summary>
@@ -172,15 +172,15 @@ Public Class SetupScreenTests
         Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Edit", "DistrictID", id, "DistrictName", name & "E")
         Assert.Contains("<td>" & name & "E</td>", Site.GetPage("/Setup/SchoolDistrict/Search?id=&Name=" & Uri.EscapeDataString(name)))
 
-        ' J321: the school's form shows the district's name as its ID is typed.
+        ' The school's form shows the district's name as its ID is typed.
         Assert.Contains("""name"":""" & name & "E""", Site.Fill(Site.GetPage("/Setup/School/Add"), "SchoolDistrictID", id))
-        ' J322: the district goes with its own vacation.
+        ' The district goes with its own vacation.
         AttendanceFeeData.Execute("INSERT INTO ""tlkpSchoolDistrictVacation"" (""SchoolDistrictID"", ""Description"") VALUES (@p0, 'Break')", CInt(id))
         Site.Post("/Setup/SchoolDistrict/DeleteSchoolDistrict", "DistrictID", id)
         Assert.DoesNotContain(name, Site.GetPage("/Setup/SchoolDistrict"))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpSchoolDistrict"" WHERE ""SchoolDistrictID"" = @p0) + " &
             "(SELECT count(*) FROM ""tlkpSchoolDistrictVacation"" WHERE ""SchoolDistrictID"" = @p0)", CInt(id))))
-        ' J322: a district added from the list's Add gets its key as the screen's Add gives it (it was stored under 0).
+        ' A district added from the list's Add gets its key as the screen's Add gives it (it was stored under 0).
         Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage("/Setup/SchoolDistrict/List"), "<a href=""([^""]*/Add[^""]*)"">Add</a>").Groups(1).Value))
         Dim listed = Regex.Match(Site.Post(FormAction(add), "Name", name), "/Setup/SchoolDistrict/Edit/(\d+)\?").Groups(1).Value
         Assert.True(CInt(listed) > CInt(id), listed)
@@ -205,7 +205,7 @@ Public Class SetupScreenTests
         Next
     End Sub
 
-    ''' <summary>J270, J271: a description's fee schedule of a date, chosen on its page (the descriptions listed, their dates
+    ''' <summary>A description's fee schedule of a date, chosen on its page (the descriptions listed, their dates
     ''' filled), a fee added through its Add link, listed in place, and the schedule deleted.</summary>
     <Fact>
     Public Sub FeeScheduleOfADateIsChosenAddedToListedAndDeleted()
@@ -225,7 +225,7 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("<td>2500.0000</td>", page())
     End Sub
 
-    ''' <summary>Issue 87: a care time saved with hours that overlap another's is flagged on the care times' list (DateRangeOverlap).</summary>
+    ''' <summary>A care time saved with hours that overlap another's is flagged on the care times' list (DateRangeOverlap).</summary>
     <Fact>
     Public Sub ACareTimeWhoseHoursOverlapAnothersIsFlaggedOnTheList()
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
@@ -235,7 +235,7 @@ Public Class SetupScreenTests
         Assert.Contains("The hours overlap another care time.", Site.GetPage("/Setup/CareTime"))
     End Sub
 
-    ''' <summary>Issue 90 case 5 (J255): a care time saved from its edit form is not compared with itself (Update leaves out form("CareTimeID")).</summary>
+    ''' <summary>A care time saved from its edit form is not compared with itself (Update leaves out form("CareTimeID")).</summary>
     <Fact>
     Public Sub ACareTimeSavedUnchangedFromItsEditFormIsNotFlagged()
         Dim tag = "T" & DateTime.Now.ToString("HHmmssfff")
@@ -247,7 +247,7 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("The hours overlap another care time.", Site.GetPage("/Setup/CareTime"))
     End Sub
 
-    ''' <summary>J286: the holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
+    ''' <summary>The holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
     ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays).</summary>
     <Fact>
     Public Sub HolidaysAreListedByPages()
@@ -267,7 +267,7 @@ Public Class SetupScreenTests
         AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""Holiday"" = @p0", tag)
     End Sub
 
-    ''' <summary>J280: a row added to an income scale of a date through its page's Add link, listed there in place.</summary>
+    ''' <summary>A row added to an income scale of a date through its page's Add link, listed there in place.</summary>
     <Fact>
     Public Sub EligibilityScaleOfADateIsAddedToAndListed()
         Dim list = Function() Site.GetPage("/Setup/FoodProgramEligibility/ListByEffectiveDate?EffectiveDate=07/01/2032&IsNew=false")
@@ -278,7 +278,7 @@ Public Class SetupScreenTests
         Assert.Contains("<td>98765.0000</td>", list())
     End Sub
 
-    ''' <summary>J300: the program search shows a typed ID's name (LookupName), and lists the programs of a display choice in place.</summary>
+    ''' <summary>The program search shows a typed ID's name (LookupName), and lists the programs of a display choice in place.</summary>
     <Fact>
     Public Sub ProgramSearchNamesTheIDAndListsByDisplay()
         Dim index = Site.GetPage("/Setup/Program")
@@ -297,7 +297,7 @@ Public Class SetupScreenTests
         Dim detail = Site.Post("/Setup/RateBook/CreateDetailRate", "RateBookID", book, "RateBookDetailID", "0", "DescriptionID", description, "RateBookDetailDisplay", "1", "Mode", "Add", "NewEffectiveDate", "01/01/2036")
         Dim detailID = Regex.Match(detail, "id=""RateBookDetailRate_RateBookDetailID"" name=""RateBookDetailID"" value=""(\d+)""").Groups(1).Value
         Dim ratesPage = "/Setup/RateBook/RateBookDetailRate?RateBookDetailID=" & detailID & "&EffectiveDate=01/01/2036&RateBookDetailDisplay=1"
-        ' J312: the rates page adds an age bracket's rates through its Add link (NewDetailRate), whose form holds the detail and date.
+        ' The rates page adds an age bracket's rates through its Add link (NewDetailRate), whose form holds the detail and date.
         Dim add = Site.GetPage(WebUtility.HtmlDecode(Regex.Match(Site.GetPage(ratesPage), "href=""([^""]*/NewDetailRate\?[^""]*)""").Groups(1).Value))
         Assert.Contains("45.5000", CallForm(Site, add, "SaveRateBookDetailRate", "StartAge", "0", "StopAge", "24", "FullTimeRateDaily", "45.5"))
 
@@ -312,7 +312,7 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("/Setup/RateBook/Delete/0.0000_24.0000", rates & shown)
     End Sub
 
-    ''' <summary>J312: the rate book page opens a new detail, its new rate sheet and the detail saved from it in place
+    ''' <summary>The rate book page opens a new detail, its new rate sheet and the detail saved from it in place
     ''' (data-call), each a fragment carrying its rules and forms; the saved detail is deleted from its own form; a book
     ''' from a provider keeps its name.</summary>
     <Fact>
@@ -344,7 +344,7 @@ Public Class SetupScreenTests
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar($"SELECT count(*) FROM ""tblRateBookDetail"" WHERE ""RateBookID"" = {book}")))
     End Sub
 
-    ''' <summary>J330, J301: the specialists' page lists a display's specialists in place and opens a specialist's worker
+    ''' <summary>The specialists' page lists a display's specialists in place and opens a specialist's worker
     ''' numbers, showing its active one as its ID is typed; the program group's form names the report format typed.</summary>
     <Fact>
     Public Sub SpecialistPageOpensItsListsAndWorkerNumbers()
@@ -358,7 +358,7 @@ Public Class SetupScreenTests
         Assert.Contains("""name"":", Site.Fill(Site.GetPage("/Setup/ProgramGroup/Add"), "TimeSheetReportFormatID", "1"))
     End Sub
 
-    ''' <summary>J315: the market rate page opens its new description form in place, and a description's list of a date
+    ''' <summary>The market rate page opens its new description form in place, and a description's list of a date
     ''' deletes that date's schedule in place.</summary>
     <Fact>
     Public Sub MarketRateDescriptionIsMadeInPlaceAndADatesScheduleDeleted()
@@ -370,7 +370,7 @@ Public Class SetupScreenTests
         Assert.Equal("The entry was successfully deleted.", SendForm(list, "RegionalMarketRate/DeleteRMRSchedule", True))
     End Sub
 
-    ''' <summary>J313: a description that a rate book detail uses is refused; one that none uses is deleted, though a
+    ''' <summary>A description that a rate book detail uses is refused; one that none uses is deleted, though a
     ''' detail's own ID is the same number.</summary>
     <Fact>
     Public Sub RateBookDetailDescriptionInUseIsRefusedAndAnUnusedOneDeleted()
@@ -384,7 +384,7 @@ Public Class SetupScreenTests
         Assert.Contains("successfully deleted", Site.Post("/Setup/RateBookDetailDescription/Delete/" & unused))
     End Sub
 
-    ''' <summary>J257: a case number mask keeps the length typed for it.</summary>
+    ''' <summary>A case number mask keeps the length typed for it.</summary>
     <Fact>
     Public Sub CaseNumberMaskKeepsTheTypedLength()
         Dim length = New Random().Next(100, 1000000).ToString()
@@ -393,7 +393,7 @@ Public Class SetupScreenTests
         Site.Post("/Setup/CaseNumberInputMask/Delete/" & length)
     End Sub
 
-    ''' <summary>J325: the track copy's criteria (a fragment) open in place, and its Paste (JSON) is called there.</summary>
+    ''' <summary>The track copy's criteria (a fragment) open in place, and its Paste (JSON) is called there.</summary>
     <Fact>
     Public Sub TrackCopyOpensInPlaceWithItsPaste()
         Dim index = Site.GetPage("/Setup/SchoolTrack")
@@ -408,17 +408,17 @@ Public Class SetupScreenTests
     Public Sub AVacationAddedFromItsTemplateLandsUnderIt()
         Dim tag = TestData.UniqueText()
         Dim template = Regex.Match(Site.Post("/Setup/SchoolTrackTemplate/Create?parentId=0", "Name", "Track " & tag), "/Setup/SchoolTrackTemplate/Edit/(\d+)\?").Groups(1).Value
-        ' J328: the vacation templates' page adds a template's vacation (AddVacationTemplate) and lists them in place.
+        ' The vacation templates' page adds a template's vacation (AddVacationTemplate) and lists them in place.
         Dim index = Site.GetPage("/Setup/SchoolTrackVacationTemplate")
         Dim add = SendForm(index, "SchoolTrackVacationTemplate/AddVacationTemplate", False, "TemplateID", template)
         Assert.Contains("name=""SchoolTrackTemplateID"" type=""text"" value=""" & template & """", add)
         Site.Post(FormAction(add), Filled(add, tag, "Break " & tag))
         Assert.Contains("Break " & tag, SendForm(index, "SchoolTrackVacationTemplate/ListContentBySchoolTemplateTrackID", True, "TemplateID", template))
-        ' J325, J326: a track's form shows its template's name as typed; the templates' page finds them in place.
+        ' A track's form shows its template's name as typed; the templates' page finds them in place.
         Assert.Contains("""name"":""Track " & tag, Site.Fill(Site.GetPage("/Setup/SchoolTrack/Add"), "SchoolTrackTemplateID", template))
         Dim search = SendForm(Site.GetPage("/Setup/SchoolTrackTemplate"), "SchoolTrackTemplate/SearchCriteria", True)
         Assert.Contains("""name"":""Track " & tag, SendForm(search, "SchoolTrackTemplate/Search", True, "Name", "Track " & tag))
-        ' J326: the template's tracks page lists a linked track under its own controller: its Delete deletes the track, not the template of its number.
+        ' The template's tracks page lists a linked track under its own controller: its Delete deletes the track, not the template of its number.
         Dim district = Regex.Match(Site.Post("/Setup/SchoolDistrict/SaveSchoolDistrict", "Mode", "Add", "DistrictID", "0", "DistrictName", "District " & tag), """DistrictID"":(\d+)").Groups(1).Value
         Dim school = Regex.Match(Site.Post("/Setup/School/Create?parentId=" & district, "Name", "School " & tag, "SchoolDistrictID", district, "Inactive", "false"), "/Setup/School/Edit/(\d+)").Groups(1).Value
         Site.Post("/Setup/SchoolTrack/Create?parentId=" & school, "Name", "Track " & tag, "Inactive", "false", "SchoolID", school)
@@ -429,13 +429,13 @@ Public Class SetupScreenTests
         Assert.Equal("/Setup/SchoolTrack/Delete/" & track, delete)
         Assert.Contains("successfully deleted", Site.Post(delete))
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpSchoolTrack"" WHERE ""SchoolTrackID"" = @p0", CInt(track))))
-        ' J326: the template goes with its vacations.
+        ' The template goes with its vacations.
         Site.Post("/Setup/SchoolTrackTemplate/Delete/" & template)
         Assert.Equal(0L, CLng(AttendanceFeeData.Scalar("SELECT (SELECT count(*) FROM ""tlkpTemplateSchoolTrack"" WHERE ""TemplateSchoolTrackID"" = @p0) + " &
             "(SELECT count(*) FROM ""tlkpTemplateSchoolTrackVacation"" WHERE ""TemplateSchoolTrackID"" = @p0)", CInt(template))))
     End Sub
 
-    ''' <summary>J321: a school goes with its tracks and their vacations; one that a child attends is refused.</summary>
+    ''' <summary>A school goes with its tracks and their vacations; one that a child attends is refused.</summary>
     <Fact>
     Public Sub ASchoolGoesWithItsTracksAndTheirVacationsUnlessAChildAttendsIt()
         Dim tag = TestData.UniqueText()
@@ -455,7 +455,7 @@ Public Class SetupScreenTests
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchool"" WHERE ""SchoolID"" = @p0", CInt(attended))))
     End Sub
 
-    ''' <summary>J324, J325: a school's hours and tracks pages open one of them in place (Information), a track with its vacations.</summary>
+    ''' <summary>A school's hours and tracks pages open one of them in place (Information), a track with its vacations.</summary>
     <Fact>
     Public Sub ASchoolsHoursAndTrackOpenInPlace()
         Dim tag = TestData.UniqueText()
@@ -472,7 +472,7 @@ Public Class SetupScreenTests
         Assert.Contains("<td>Break " & tag & "</td>", information)
     End Sub
 
-    ''' <summary>J325: a vacation's Delete in its track's Information deletes that vacation, not the track of its number.</summary>
+    ''' <summary>A vacation's Delete in its track's Information deletes that vacation, not the track of its number.</summary>
     <Fact>
     Public Sub AVacationDeletedFromItsTrackInformationLeavesTheTracks()
         Dim tag = TestData.UniqueText()
@@ -490,7 +490,7 @@ Public Class SetupScreenTests
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpSchoolTrack"" WHERE ""SchoolTrackID"" = @p0", CInt(track))))
     End Sub
 
-    ''' <summary>J265: a document category that a family document files under is refused (the database's key).</summary>
+    ''' <summary>A document category that a family document files under is refused (the database's key).</summary>
     <Fact>
     Public Sub ADocumentCategoryInUseIsRefused()
         Dim tag = TestData.UniqueText()
@@ -509,7 +509,7 @@ Public Class SetupScreenTests
         Dim page = Site.GetPage("/Setup/Agency/Edit/" & id)
         Assert.Contains("No logo is stored.", page)
 
-        ' J248: Update saves the logo chosen in the form's uploads (AgencyLogo renders them; SaveLogo reads them), and DeleteLogo clears it.
+        ' Update saves the logo chosen in the form's uploads (AgencyLogo renders them; SaveLogo reads them), and DeleteLogo clears it.
         PostWithFiles(page, "/Setup/Agency/Update/" & id, "logo", "AgencyID", id, "Name", name & "E", "Inactive", "false")
         Dim edit = Site.GetPage("/Setup/Agency/Edit/" & id)
         Assert.Contains("value=""" & name & "E""", edit)

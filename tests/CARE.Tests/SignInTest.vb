@@ -30,7 +30,7 @@ Public Class SignInTest
         Assert.DoesNotContain("Provider Payment", dashboard)
     End Sub
 
-    ''' <summary>J001: the login page's Forgot password mails the user named a temporary password (the SendGrid stand-in's
+    ''' <summary>The login page's Forgot password mails the user named a temporary password (the SendGrid stand-in's
     ''' file), which signs in to the change page; that page checks the current password (ValidateCurrentPassword) before it posts.</summary>
     <Fact>
     Public Sub ForgotPasswordMailsATemporaryPasswordWhoseChangePageChecksIt()

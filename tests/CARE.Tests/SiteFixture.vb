@@ -9,7 +9,7 @@ Imports System.Text.RegularExpressions
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The started site that the screen tests share (PLAN.md "HTTP tests"): tools/start.sh runs once, the seeded
+''' The started site that the screen tests share: tools/start.sh runs once, the seeded
 ''' administrator signs in over HTTP behind the expired licence, and tools/stop.sh runs at the end.
 ''' The port is CARE_PORT (default 18080); PostgreSQL's is CARE_PGPORT, as tools/start.sh takes it.
 ''' </summary>

@@ -55,7 +55,7 @@ Public Class UtilitiesScreenTests
         Assert.False(CBool(Sql("SELECT ""CanView"" FROM ""tlnkSecurity"" WHERE ""SecurityID"" = @p0", CInt(right))))
     End Sub
 
-    ''' <summary>J345, J347: any group's rights show on the Security page (its script running), whose group and user forms
+    ''' <summary>Any group's rights show on the Security page (its script running), whose group and user forms
     ''' open in place and call their actions from it; their checks refuse another group's name.</summary>
     <Fact>
     Public Sub TheSecurityPageShowsAnyGroupAndOpensItsFormsInPlace()
@@ -87,7 +87,7 @@ Public Class UtilitiesScreenTests
         Assert.Equal(groupName & "e", Sql("SELECT ""GroupName"" FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
     End Sub
 
-    ''' <summary>J356: the Security area's page opens its new user, group, copy and user forms in place; a new user of a
+    ''' <summary>The Security area's page opens its new user, group, copy and user forms in place; a new user of a
     ''' group joins it and the Default role.</summary>
     <Fact>
     Public Sub TheSecurityAreaOpensItsFormsInPlaceAndAddsAUser()
@@ -119,7 +119,7 @@ Public Class UtilitiesScreenTests
         Assert.Equal(0L, Sql("SELECT count(*) FROM ""tlkpGroup"" WHERE ""GroupID"" = @p0", groupID))
     End Sub
 
-    ''' <summary>J356: an encoded password (StrEncode's output holds any character, 0 too) is saved for a new user on each of
+    ''' <summary>An encoded password (StrEncode's output holds any character, 0 too) is saved for a new user on each of
     ''' twenty tries, and such a value is read back as it was written.</summary>
     <Fact>
     Public Sub EncodedPasswordsAreSavedEveryTimeAndReadBackEqual()
@@ -143,7 +143,7 @@ Public Class UtilitiesScreenTests
         End Using
     End Sub
 
-    ''' <summary>J347/J356: a user who has signed in (its preferences) and has a division is deleted on either security screen,
+    ''' <summary>A user who has signed in (its preferences) and has a division is deleted on either security screen,
     ''' with them; a user the audit log names is refused.</summary>
     <Fact>
     Public Sub AUserIsDeletedWithItsPreferencesAndDivisionsUnlessTheAuditLogNamesIt()
@@ -185,7 +185,7 @@ Public Class UtilitiesScreenTests
         Assert.Matches("^\{""pswdStrength"":[1-9]", Site.Fill(Site.GetPage("/Utilities/User/Add"), "Password", "Passw0rd!x"))
     End Sub
 
-    ''' <summary>Issue 86 case 1: a user whose group holds the seeded right "DATA All Divisions" is refused a family of a division
+    ''' <summary>A user whose group holds the seeded right "DATA All Divisions" is refused a family of a division
     ''' not set on the user, with the code's message, and sees it once the users screen gives the user that division.</summary>
     <Fact>
     Public Sub AUserSeesTheDivisionsSetOnTheUser()
@@ -215,7 +215,7 @@ Public Class UtilitiesScreenTests
         Assert.Contains("<p id=""right"">Family " & familyID & ":", Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, right("false")))
         Assert.Contains("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
         Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Show/" & familyID, Nothing))
-        ' Issue 86 case 2: its save, refused, answers with the refusal, and nothing is saved.
+        ' Its save, refused, answers with the refusal, and nothing is saved.
         Assert.Contains(refused, Site.Fetch(session, "/CaseManagement/Family/Update/" & familyID, SiteFixture.Form("PrimaryLastName", "Changed")))
         Assert.Equal("Family" & familyID, Sql("SELECT ""PrimaryLastName"" FROM ""tblFamily"" WHERE ""FamilyID"" = @p0", familyID))
         Site.Post("/Utilities/UserRestrictedRights/Update/" & familyID & "?parentId=" & userID, right("true"))
@@ -224,7 +224,7 @@ Public Class UtilitiesScreenTests
         Assert.DoesNotContain("<td>Family " & familyID & "</td>", Site.GetPage("/Utilities/UserRestrictedRights/RightsListContent?UserID=" & userID))
     End Sub
 
-    ''' <summary>Issue 87: a user's page links the restricted rights only for a user whose group may view them (UserRestrictedRightsObj).</summary>
+    ''' <summary>A user's page links the restricted rights only for a user whose group may view them (UserRestrictedRightsObj).</summary>
     <Fact>
     Public Sub TheUserPageOffersRestrictedRightsOnlyToAUserWhoMayViewThem()
         Dim groupID = NewGroupWithAllRights()
@@ -324,7 +324,7 @@ Public Class UtilitiesScreenTests
         End Try
     End Sub
 
-    ''' <summary>J352: the Misc. Format options save as the page shows them, and its attendance entry default 2 is stored as
+    ''' <summary>The Misc. Format options save as the page shows them, and its attendance entry default 2 is stored as
     ''' txtChildID, which the attendance entry's default cursor then takes.</summary>
     <Fact>
     Public Sub MiscFormatOptionsSaveAsShownAndSetTheAttendanceEntryDefault()
@@ -342,7 +342,7 @@ Public Class UtilitiesScreenTests
         End Try
     End Sub
 
-    ''' <summary>Issue 93: the 801A income ceiling (801ASMI) is set on the State Report Format page, and the CDD-801A report's
+    ''' <summary>The 801A income ceiling (801ASMI) is set on the State Report Format page, and the CDD-801A report's
     ''' header prints it over a child of our own scheduled in February 2026.</summary>
     <Fact>
     Public Sub The801AIncomeCeilingSetOnItsPagePrintsInTheCDD801A()
@@ -386,7 +386,7 @@ Public Class UtilitiesScreenTests
         Assert.Contains("Shown label", Site.GetPage(all))
     End Sub
 
-    ''' <summary>J343: the blank form chosen again, the control lookup answers no list (500): the page's script empties the control list.</summary>
+    ''' <summary>The blank form chosen again, the control lookup answers no list (500): the page's script empties the control list.</summary>
     <Fact>
     Public Sub TheBlankFormEmptiesTheControlList()
         Dim script = Regex.Match(Site.GetPage("/Utilities/CustomProperties"), "<script type=""text/javascript"">(.*?)</script>", RegexOptions.Singleline).Groups(1).Value
@@ -397,7 +397,7 @@ Public Class UtilitiesScreenTests
         Assert.Equal("", engine.Execute("list.innerHTML").GetCompletionValue().ToString())
     End Sub
 
-    ''' <summary>J343: each property's Add form names as its value (the rule's field) the input that Create reads for it: Visible's its True/false list, its text box left empty.</summary>
+    ''' <summary>Each property's Add form names as its value (the rule's field) the input that Create reads for it: Visible's its True/false list, its text box left empty.</summary>
     <Fact>
     Public Sub EachPropertysAddFormChecksTheInputItsValueComesFrom()
         Dim controlName = "Control" & TestData.UniqueText()
@@ -411,7 +411,7 @@ Public Class UtilitiesScreenTests
                                                     "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", "", "PropertyValue", ""))
     End Sub
 
-    ''' <summary>J343: the notice's seeded "print first page only" default (DefaultValue, property 5) is saved from its True/false list.</summary>
+    ''' <summary>The notice's seeded "print first page only" default (DefaultValue, property 5) is saved from its True/false list.</summary>
     <Fact>
     Public Sub TheFirstPageOnlyDefaultIsSavedFromItsTrueFalseList()
         Dim controlID = Sql("SELECT ""ObjectControlID"" FROM ""tlkpObjectControl"" WHERE ""CARENETControlName"" = 'PrintFirstPageOnly'").ToString()
@@ -571,7 +571,7 @@ Public Class UtilitiesScreenTests
         Sql("DELETE FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0 AND ""Image"" = @p1", queueID, png)
     End Sub
 
-    ''' <summary>J339: the 8501 queue's Add form adds a family's row with its effective date.</summary>
+    ''' <summary>The 8501 queue's Add form adds a family's row with its effective date.</summary>
     <Fact>
     Public Sub The8501QueueAddsARowFromItsForm()
         Dim familyID = NewFamily(Nothing, 1)
