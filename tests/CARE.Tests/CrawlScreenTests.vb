@@ -2,7 +2,7 @@ Imports System.Net
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' Failures that the crawl of every menu screen found (crawl-report.md), each through its screen over HTTP.
+''' Failures that the crawl of every menu screen found, each through its screen over HTTP.
 ''' </summary>
 <Collection("Site")>
 Public Class CrawlScreenTests
