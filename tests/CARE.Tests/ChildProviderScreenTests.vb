@@ -88,10 +88,10 @@ Public Class ChildProviderScreenTests
         Dim familyID = ChildProviderData.NewFamily(), name = "Kid" & TestData.UniqueText(), ssn = (100000000 + (Guid.NewGuid().GetHashCode() And &H7FFFFFFF) Mod 500000000).ToString("000-00-0000")
         Dim page = Site.Post("/CaseManagement/Child/Create", ChildProviderData.ChildFields(familyID, name, "01/02/2020").Concat({"SSN", ssn}).ToArray())
         Dim childID = Regex.Match(page, "<h2>Child (\d+):").Groups(1).Value
-        Dim check = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID), "CheckForDuplicateSSN")
+        Dim check = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Child/New?familyId=" & familyID), "CheckForDuplicateSSN")
         Assert.Contains("""isDuplicate"":true", Site.GetPage(check & "?ChildSSN=" & ssn & "&ChildIDToExclude=0"))
         Assert.Contains("""isDuplicate"":false", Site.GetPage(check & "?ChildSSN=" & ssn & "&ChildIDToExclude=" & childID))
-        Assert.Contains("""Name"":""" & name & " Tester""", Site.GetPage(ChildProviderData.Joined(page, "LookupName") & "?id=" & childID))
+        Assert.Contains("""Name"":""" & name & " Tester""", Site.GetPage(ChildProviderData.ActionAddress(page, "LookupName") & "?id=" & childID))
     End Sub
 
     ''' <summary>An immunization is saved by its code from the child's immunization tab.</summary>
@@ -99,7 +99,7 @@ Public Class ChildProviderScreenTests
     Public Sub ImmunizationIsSavedFromTheChildsTab()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText()), code = TestData.UniqueText()
         AttendanceFeeData.Execute("INSERT INTO ""tlkpImmunization"" (""ImmunizationCode"", ""Immunization"") VALUES (@p0, 'Test')", code)
-        Dim save = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/Immunization/" & childID), "UpdateImmunization")
+        Dim save = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Child/Immunization/" & childID), "UpdateImmunization")
         Assert.Contains("""success"":""true""", Site.Post(save, "ID", "0", "ChildID", childID.ToString(), "ImmunizationCode", code, "ImmunizationDate", "01/02/2026", "ExemptStopDate", "", "ExemptReasonID", "0", "ExemptReasonText", ""))
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlnkChildImmunization"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
@@ -111,7 +111,7 @@ Public Class ChildProviderScreenTests
     <InlineData("ChildSchedule/List?childID={0}", "CompanyLookUp", "", "<ul>")>
     Public Sub ChildPageOpensItsFragmentsInPlace(page As String, action As String, query As String, answer As String)
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
-        Dim url = ChildProviderData.Joined(Site.GetPage("/CaseManagement/" & String.Format(page, childID)), action)
+        Dim url = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/" & String.Format(page, childID)), action)
         Assert.Contains(answer, Site.GetPage(url & "?" & String.Format(query, childID)))
     End Sub
 
@@ -125,8 +125,8 @@ Public Class ChildProviderScreenTests
         Dim hours = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSchoolHours"" (""SchoolHoursID"", ""SchoolID"", ""SchoolHoursDescription"", ""MondayHours"", ""TuesdayHours"", ""WednesdayHours"", ""ThursdayHours"", ""FridayHours"") " &
             "SELECT coalesce(max(""SchoolHoursID""), 0) + 1, @p1, @p0, true, true, true, true, true FROM ""tlkpSchoolHours"" RETURNING ""SchoolHoursID""", "Hours " & name, CInt(school)).ToString()
         Dim add = Site.GetPage("/CaseManagement/Child/" & childID & "/School/Add")
-        Assert.Contains("value=""" & track & """>Track " & name & "<", Site.Post(ChildProviderData.Joined(add, "SchoolTracksPerSchool"), "SchoolID", school))
-        Assert.Contains("value=""" & hours & """>Hours " & name & "<", Site.Post(ChildProviderData.Joined(add, "SchoolHoursPerSchool"), "SchoolID", school))
+        Assert.Contains("value=""" & track & """>Track " & name & "<", Site.Post(ChildProviderData.ActionAddress(add, "SchoolTracksPerSchool"), "SchoolID", school))
+        Assert.Contains("value=""" & hours & """>Hours " & name & "<", Site.Post(ChildProviderData.ActionAddress(add, "SchoolHoursPerSchool"), "SchoolID", school))
         Site.Post("/CaseManagement/Child/" & childID & "/School/Create", "ChildID", childID.ToString(), "SchoolID", school, "SchoolTrackID", track, "SchoolHoursID", hours, "StartDate", "01/05/2026", "StopDate", "")
         Assert.Equal(track & ":" & hours, CStr(AttendanceFeeData.Scalar("SELECT concat(""SchoolTrackID"", ':', ""SchoolHoursID"") FROM ""tlnkChildSchool"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
@@ -155,7 +155,7 @@ Public Class ChildProviderScreenTests
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
         Assert.Contains("<td>" & childID & "</td><td>" & programID & "</td><td>1/1/2027</td>", tab)
         Assert.Contains("""count"":1", PageCalls.CallButton(Site, tab, "ChildProgram/NOATemplateSelection", "ChildProgram/NOATemplateCount", typed))
-        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
+        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.ActionAddress(tab, "ChildProgram/GenerateNOAOption_NewProgram") & "?ProgramNew=true"))
         Dim templates = PageCalls.CallForm(Site, tab, "ChildProgram/NOATemplateSelection", typed)
         Assert.Contains(text, templates)
         Dim generated = PageCalls.CallForm(Site, templates, "ChildProgram/GenerateNOA", "TemplateID", "0")
@@ -559,8 +559,8 @@ Public Class ChildProviderScreenTests
         Dim update = Regex.Match(Site.GetPage(edit), "<form method=""post"" action=""([^""]*)""").Groups(1).Value
         Assert.Contains("1/9/2027", Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/09/2027"))
         Site.Post(update, "AbsenceTypeID", typeID.ToString(), "StartDate", "01/04/2027", "StopDate", "01/05/2027")
-        Assert.Contains("""Excused"":", Site.Post(ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/Absences/" & childID), "UpdateAbsCounts")))
-        Dim validate = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/" & childID & "/Absences/Add"), "ValidateAbsence")
+        Assert.Contains("""Excused"":", Site.Post(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Child/Absences/" & childID), "UpdateAbsCounts")))
+        Dim validate = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Child/" & childID & "/Absences/Add"), "ValidateAbsence")
         Dim check = Function(stopDate As String) Site.Post(validate, "ID", "0", "ChildID", childID.ToString(),
                                                           "AbsenceTypeID", typeID.ToString(), "StartDate", "01/06/2027", "StopDate", stopDate)
         ChildProviderData.WithOption("MaximumBestInterestDays", "3",
@@ -664,8 +664,8 @@ Public Class ChildProviderScreenTests
         Assert.Contains("EditProgram/" & scheduleID & "?ScheduleId=" & scheduleID & "&ProgramID=" & programID & "&", Site.GetPage(route & "List"))
         Assert.Contains("""success"":1", Site.GetPage(route & "UpdateDefaultProgram?ChildID=" & childID & "&ProgramID=" & programID))
         Dim tab = Site.GetPage("/CaseManagement/Child/Program/" & childID)
-        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/GenerateNOAOption_NewProgram") & "?ProgramNew=false"))
-        Assert.Contains("NOA templates: 0", Site.GetPage(ChildProviderData.Joined(tab, "ChildProgramSchedule/NOATemplateSelection") & "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=CHILD&GenerateNOAOption=1"))
+        Assert.Contains("""option"":", Site.GetPage(ChildProviderData.ActionAddress(tab, "ChildProgramSchedule/GenerateNOAOption_NewProgram") & "?ProgramNew=false"))
+        Assert.Contains("NOA templates: 0", Site.GetPage(ChildProviderData.ActionAddress(tab, "ChildProgramSchedule/NOATemplateSelection") & "?ChildID=" & childID & "&EffectiveDate=01/01/2027&NOACategoryCode=CHILD&GenerateNOAOption=1"))
         Assert.Contains("""count"":0", PageCalls.CallButton(Site, tab, "ChildProgramSchedule/NOATemplateSelection", "ChildProgramSchedule/NOATemplateCount", "EffectiveDate", "01/01/2027"))
         Using db As New CAREEntities
             Assert.Equal(programID, db.Children.Single(Function(c) c.ID = childID).DefaultProgramID.Value)
@@ -1175,7 +1175,7 @@ Friend Module ChildProviderData
         Return CInt(Regex.Match(page, "<h2>Schedule (\d+): child " & childID).Groups(1).Value)
     End Function
     ''' <summary>The address a page gives a control of the action (a form's action, a data-fill, a check's url), as the page calls it.</summary>
-    Function Joined(page As String, action As String) As String
+    Function ActionAddress(page As String, action As String) As String
         Dim found = Regex.Match(page, "(?:action=""|data-fill=""|""url"":"")([^""]*/" & action & "\b[^""]*)""")
         Assert.True(found.Success, action & " is not on the page")
         Return Net.WebUtility.HtmlDecode(found.Groups(1).Value)

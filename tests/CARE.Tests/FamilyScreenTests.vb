@@ -88,22 +88,22 @@ Public Class FamilyScreenTests
         Dim ssn = (100000000 + (Guid.NewGuid().GetHashCode() And &H7FFFFFFF) Mod 500000000).ToString("000-00-0000")
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
         Sql("UPDATE ""tblProvider"" SET ""TaxID"" = '" & ssn & "' WHERE ""ProviderID"" = " & providerID)
-        Dim check = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/Add"), "CheckForDuplicateSSN")
+        Dim check = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/Add"), "CheckForDuplicateSSN")
         Assert.Contains("Provider ID " & providerID & " has Tax ID matching the SSN.", Site.GetPage(check & "?FamilySSN=" & ssn))
         Dim name = "Forms" & TestData.UniqueText(), id = AddFamily(name)
         Dim page = Site.GetPage("/CaseManagement/Family/Show/" & id)
-        Assert.Contains("""name"":""Ann " & name & """", Site.GetPage(ChildProviderData.Joined(page, "LookupName") & "?id=" & id))
-        Assert.Contains("action=""/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker""", Site.GetPage(ChildProviderData.Joined(page, "EssentialWorkerApplication")))
-        Dim projection = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/FamilyFee/" & id), "FamilyFeeProjectionResult")
+        Assert.Contains("""name"":""Ann " & name & """", Site.GetPage(ChildProviderData.ActionAddress(page, "LookupName") & "?id=" & id))
+        Assert.Contains("action=""/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker""", Site.GetPage(ChildProviderData.ActionAddress(page, "EssentialWorkerApplication")))
+        Dim projection = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/FamilyFee/" & id), "FamilyFeeProjectionResult")
         Assert.Contains("Fee projection of family " & id & " from 1/1/2027 to 12/31/2027", Site.GetPage(projection & "?FamilyID=" & id & "&CalledByNOA=0&EffectiveDate=01/15/2027"))
-        Assert.Contains("""isValid"":true", Site.GetPage(ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/CaseInformation/" & id), "ValidateCreateComplianceTaskOnCertDateChange")))
+        Assert.Contains("""isValid"":true", Site.GetPage(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/CaseInformation/" & id), "ValidateCreateComplianceTaskOnCertDateChange")))
     End Sub
 
     ''' <summary>The need status tab tells whether the primary parent has a need status.</summary>
     <Fact>
     Public Sub NeedStatusTabTellsWhetherThePrimaryParentHasOne()
         Dim id = AddFamily("Need" & TestData.UniqueText())
-        Assert.Contains("""result"":false", Site.GetPage(ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/NeedStatus/" & id), "PrimaryParentNeedStatus") & "?familyId=" & id))
+        Assert.Contains("""result"":false", Site.GetPage(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/NeedStatus/" & id), "PrimaryParentNeedStatus") & "?familyId=" & id))
     End Sub
 
     ''' <summary>The family fee of an income record: its income total picks the highest bracket it reaches in the
@@ -157,9 +157,9 @@ Public Class FamilyScreenTests
              INSERT INTO ""tlkpNOATemplate"" (""NOATypeID"", ""NOACategoryID"", ""TemplateType"", ""NOAText"", ""Spanish"", ""Determination"", ""InitialApproval"", ""Change"", ""Recertification"", ""Denied"", ""Terminated"", ""PaymentChange"", ""DelinquentFee"", ""Referral"", ""Ineligibility"", ""ReqRcpt"", ""ReqChange"", ""Checklist"")
              SELECT 0, ""NOACategoryID"", 'Income', 'From @@PrevIncome to @@CurIncome, fee @@PrevFeesFT to @@CurFeesFT, size @@CurSize.', false, false, false, false, false, false, false, false, false, false, false, false, false, false FROM c")
         Dim path = "/CaseManagement/Family/" & id & "/IncomeFee/"
-        Dim check = ChildProviderData.Joined(Site.GetPage(path & "Show/" & current), "CheckIncomeExceedsMaxPercent")
+        Dim check = ChildProviderData.ActionAddress(Site.GetPage(path & "Show/" & current), "CheckIncomeExceedsMaxPercent")
         Assert.Contains("""IncomeExcess"":true,""IncomeExceedsMaxPercent"":85", Site.GetPage(check & "?familyIncomeFeeHistoryID=" & current))
-        Dim initial = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Child/New?familyId=" & id), "HasInitialIncome")
+        Dim initial = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Child/New?familyId=" & id), "HasInitialIncome")
         ChildProviderData.WithOption("NotifyIncomeCheckUponNewChild", "1", Sub() Assert.Contains("""hasIncome"":1", Site.GetPage(initial & "?FamilyID=" & id)))
         Assert.Contains("""IncomeExcess"":false", Site.GetPage(path & "CheckIncomeExceedsMaxPercent?familyIncomeFeeHistoryID=" & prior))
 
@@ -223,7 +223,7 @@ Public Class FamilyScreenTests
         Assert.Contains(text, shown)
         Dim noaID = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""FamilyID"" = " & id))
 
-        Dim copied = Site.Post(ChildProviderData.Joined(Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & noaID), "CopyNOA"))
+        Dim copied = Site.Post(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/FamilyNOA/Show?familyID=" & id & "&ID=" & noaID), "CopyNOA"))
         Dim copyID = CInt(Regex.Match(copied, """newNOAID"":(\d+)").Groups(1).Value)
         Assert.NotEqual(noaID, copyID)
         Dim tab = Site.GetPage("/CaseManagement/Family/NOA/" & id)
@@ -910,7 +910,7 @@ Public Class FamilyScreenTests
         Dim document = Regex.Match(listed, "familyDocumentID=(\d+)").Groups(1).Value
         Assert.Equal(text, Site.GetPage("/CaseManagement/FamilyLaserficheDocument/ShowDocument?familyDocumentID=" & document))
 
-        Dim search = ChildProviderData.Joined(Site.GetPage("/CaseManagement/Family/LaserficheDocuments/" & id), "ListBySearchQuery")
+        Dim search = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/LaserficheDocuments/" & id), "ListBySearchQuery")
         Assert.Contains("<td>March stub</td>", Site.GetPage(search & "?parentId=" & id & "&query=&query=pay&query=march"))
         Assert.DoesNotContain("<td>March stub</td>", Site.GetPage(search & "?parentId=" & id & "&query=&query=&query=april"))
 
@@ -1024,12 +1024,12 @@ Public Class FamilyScreenTests
 
         Dim schedule = Site.Post("/CaseManagement/FamilyEmploymentSchedule/Create?Header=h&familyEmploymentID=" & employment, "EffectiveDate", "02/01/2026", "WeeklyHours", "0", "Memo", "no hours")
         Assert.Contains("no hours", Site.GetPage(page))
-        Dim validated = Site.GetPage(ChildProviderData.Joined(schedule, "ValidateEmploymentSchedule") & "?" & Regex.Match(schedule, "FamilyEmploymentScheduleID=\d+").Value)
+        Dim validated = Site.GetPage(ChildProviderData.ActionAddress(schedule, "ValidateEmploymentSchedule") & "?" & Regex.Match(schedule, "FamilyEmploymentScheduleID=\d+").Value)
         Assert.Contains("""FamilyEmploymentID"":" & employment, validated)
         Assert.DoesNotContain("no hours", Site.GetPage(page))
 
         Dim employer = Sql("INSERT INTO ""tlkpEmployer"" (""Employer"") VALUES ('Lookup employer') RETURNING ""EmployerID""")
-        Assert.Contains("""name"":""Lookup employer""", Site.GetPage(ChildProviderData.Joined(Site.GetPage("/CaseManagement/FamilyEmployment/Add"), "getEmployer") & "?EmployerID=" & employer.ToString()))
+        Assert.Contains("""name"":""Lookup employer""", Site.GetPage(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/FamilyEmployment/Add"), "getEmployer") & "?EmployerID=" & employer.ToString()))
     End Sub
 
     ''' <summary>An income/fee record added from its form (InitialStateMedian posted as one value) shows its fee for the family's
@@ -1044,7 +1044,7 @@ Public Class FamilyScreenTests
         Assert.Contains("name=""InitialStateMedian"" type=""radio"" value=""False""", Site.GetPage(path & "Add?familyID=" & id))
         Dim form = {"FamilyID", id.ToString(), "IncomeTotal", "0", "IncomeAssessment", "0", "EffectiveDate", "01/01/2026", "FamilyFeeEffectiveDate", "02/01/2026", "FoodProgramCertDate", "01/01/2026",
                     "Size", "3", "FoodProgramSize", "3", "FamilyFeeType", "0", "WaiveFee", "false", "WaiveFoodProgramEligibility", "false", "InitialStateMedian", "True", "FamilyFeeScheduleDate", ""}
-        Dim feeDate = ChildProviderData.Joined(Site.GetPage(path & "Add?familyID=" & id), "RecalculateFamilyFeeEffectiveDate")
+        Dim feeDate = ChildProviderData.ActionAddress(Site.GetPage(path & "Add?familyID=" & id), "RecalculateFamilyFeeEffectiveDate")
         Assert.Contains("""newFamilyFeeEffectiveDate"":", Site.GetPage(feeDate & "?IncomeEffectiveDate=01/01/2026"))
         Site.Post(path & "Create", form)
         ' The form checks the family's other records for its dates before it saves.
