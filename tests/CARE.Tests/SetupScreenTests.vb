@@ -547,7 +547,6 @@ Public Class SetupScreenTests
         End Using
     End Function
 
-    ''' <summary>The form's action, where its fields are posted.</summary>
     ''' <summary>A form of a setup page (or of a fragment that it opened in place, data-call), sent as the browser or
     ''' care.js sends it: its fields, the given ones typed in.</summary>
     Private Function SendForm(page As String, action As String, inPlace As Boolean, ParamArray typed As String()) As String
@@ -562,6 +561,7 @@ Public Class SetupScreenTests
         Return If(form.Groups(1).Value = "get", Site.GetPage(path & "?" & SiteFixture.Form(fields.ToArray())), Site.Post(path, fields.ToArray()))
     End Function
 
+    ''' <summary>The form's action, where its fields are posted.</summary>
     Private Shared Function FormAction(page As String) As String
         Return WebUtility.HtmlDecode(Regex.Match(page, "<form method=""post"" action=""([^""]*)"">").Groups(1).Value)
     End Function
