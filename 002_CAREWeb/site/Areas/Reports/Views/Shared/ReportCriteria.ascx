@@ -1,5 +1,5 @@
 <%@ Control Language="VB" Inherits="System.Web.Mvc.ViewUserControl" %>
-<%-- A report's criteria form (PLAN.md "Reports"), posted to the action named first in the model "Action Field Field ...":
+<%-- A report's criteria form, posted to the action named first in the model "Action Field Field ...":
      each field is a form name that the action reads; "Name?" is a check box, "Name=v:Label|v:Label" a choice (_ for a
      space), "Name*v:Label|..." radio buttons with none chosen (the field is then not posted), "Name~v" a box holding v; a plain box shows ViewData(Name) when the controller sets it,
      "Name!" one the report cannot run without (data-required: its client rules, care.js, then fail when it is empty).
