@@ -6,9 +6,9 @@
     <% For Each a In Model %>
         <tr><td><%= Html.Encode(a.FamilyName) %></td><td><%= Html.Encode(a.ChildName) %></td><td><%= a.InvoiceID %></td>
             <td><%= a.StartDate.ToString("MM/dd/yyyy") %></td><td><%= a.StopDate.ToString("MM/dd/yyyy") %></td>
-            <td><%= CDec(If(a.Total, 0D)).ToString("0.00") %></td><td><%= CDec(If(a.Rate, 0D)).ToString("0.00") %></td><td><%= CDec(If(a.Units, 0D)).ToString("0.##") %></td>
-            <td><%= CDec(If(a.RealTotal, 0D)).ToString("0.00") %></td><td><%= CDec(If(a.RealRate, 0D)).ToString("0.00") %></td><td><%= CDec(If(a.RealUnits, 0D)).ToString("0.##") %></td>
-            <td class="adjustment"><%= CDec(If(a.AdjustmentTotal, 0D)).ToString("0.00") %></td></tr>
+            <td><%= If(a.Total, 0D).ToString("0.00") %></td><td><%= If(a.Rate, 0D).ToString("0.00") %></td><td><%= If(a.Units, 0D).ToString("0.##") %></td>
+            <td><%= If(a.RealTotal, 0D).ToString("0.00") %></td><td><%= If(a.RealRate, 0D).ToString("0.00") %></td><td><%= If(a.RealUnits, 0D).ToString("0.##") %></td>
+            <td class="adjustment"><%= If(a.AdjustmentTotal, 0D).ToString("0.00") %></td></tr>
     <% Next %>
         <tr><td colspan="11">Grand total</td><td id="grandtotal"><%= CDec(If(ViewData("GrandTotal"), 0D)).ToString("0.00") %></td></tr>
     </table>
