@@ -24,10 +24,10 @@
        <label for="FoodProgramSize">Food program size</label> <%= Html.TextBox("FoodProgramSize", Model.FoodProgramSize) %>
        <label for="Report801Aand801BSize">801A/801B size</label> <%= Html.TextBox("Report801Aand801BSize", Model.Report801Aand801BSize) %></p>
     <p><% If allowed("AllowView_FFT") Then %><label for="FamilyFeeType">Fee type</label> <%= Html.TextBox("FamilyFeeType", Model.FamilyFeeType, locked(If(Model.ID > 0, "AllowEdit_FFT", "AllowAdd_FFT"))) %><% End If %>
-       <label><%= Html.CheckBox("WaiveFee", CBool(Model.WaiveFee)) %> Waive fee</label>
-       <label><%= Html.CheckBox("WaiveFoodProgramEligibility", CBool(Model.WaiveFoodProgramEligibility)) %> Waive food program eligibility</label></p>
-    <p><label><%= Html.RadioButton("InitialStateMedian", "True", CBool(Model.InitialStateMedian)) %> Initial</label>
-       <label><%= Html.RadioButton("InitialStateMedian", "False", Not CBool(Model.InitialStateMedian)) %> Recertification</label>
+       <label><%= Html.CheckBox("WaiveFee", Model.WaiveFee) %> Waive fee</label>
+       <label><%= Html.CheckBox("WaiveFoodProgramEligibility", Model.WaiveFoodProgramEligibility) %> Waive food program eligibility</label></p>
+    <p><label><%= Html.RadioButton("InitialStateMedian", "True", Model.InitialStateMedian) %> Initial</label>
+       <label><%= Html.RadioButton("InitialStateMedian", "False", Not Model.InitialStateMedian) %> Recertification</label>
        <label><%= Html.CheckBox("NewFamilyFeeSchedule", Model.NewFamilyFeeSchedule.GetValueOrDefault()) %> New fee schedule</label>
        <% If CBool(If(ViewData("AllowView_FFSched"), False)) Then %><label for="FamilyFeeScheduleDate">Fee schedule date</label> <%= Html.TextBox("FamilyFeeScheduleDate", d(Model.FamilyFeeScheduleDate), locked("AllowEdit_FFSched")) %><% End If %></p>
     <input type="submit" value="Save" />
