@@ -4,5 +4,5 @@
     <h3>Contacts</h3>
     <p><a href="<%= Url.Action("Add", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID}) %>">Add</a></p>
     <% Html.RenderAction("ListContent", "FamilyContact", New With {.Area = "CaseManagement", .parentId = Model.ID}) %>
-    <form data-call method="get" action="<%= Url.Action("CellPhoneContacts", "FamilyContact", New With {.Area = "CaseManagement", .familyContactID = CType(Nothing, Object)}) %>"><%= Html.Hidden("FamilyID", Model.ID) %><input type="submit" value="Has a cell phone contact?" /></form>
+    <form data-call method="get" action="<%= Url.Action("CellPhoneContacts", "FamilyContact", New With {.Area = "CaseManagement", .familyContactID = Nothing}) %>"><%= Html.Hidden("FamilyID", Model.ID) %><input type="submit" value="Has a cell phone contact?" /></form>
 </asp:Content>

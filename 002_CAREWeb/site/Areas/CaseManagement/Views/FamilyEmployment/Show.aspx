@@ -13,12 +13,12 @@
            Dim schedules = Url.Action("Add", "FamilyEmploymentSchedule") & "?Header=" & Url.Encode(Model.CompanyName) & "&familyEmploymentID=" & Model.ID %>
     <% If may("FamilyEmploymentForm", Function(r) r.CanEdit) Then %><p><a href="<%= Url.Action("Edit", New With {.id = Model.ID, .parentId = ViewData("parentId")}) %>">Edit</a></p><% End If %>
     <h3>Contacts</h3>
-    <p><a href="<%= Url.Action("Add", "FamilyEmploymentContacts", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>">Add a contact</a></p>
-    <% Html.RenderAction("ListContent", "FamilyEmploymentContacts", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", "FamilyEmploymentContacts", New With {.id = Nothing, .parentId = Model.ID}) %>">Add a contact</a></p>
+    <% Html.RenderAction("ListContent", "FamilyEmploymentContacts", New With {.id = Nothing, .parentId = Model.ID}) %>
     <% If may("FamilyEmploymentScheduleForm", Function(r) r.CanView) Then %>
     <h3>Schedules</h3>
     <% If may("FamilyEmploymentScheduleForm", Function(r) r.CanAdd) Then %><p><a href="<%= schedules %>">Add a schedule</a></p><% End If %>
-    <% Html.RenderAction("ListContent", "FamilyEmploymentSchedule", New With {.id = CType(Nothing, Object), .familyEmploymentID = Model.ID, .Header = Model.CompanyName}) %>
+    <% Html.RenderAction("ListContent", "FamilyEmploymentSchedule", New With {.id = Nothing, .familyEmploymentID = Model.ID, .Header = Model.CompanyName}) %>
     <% End If %>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>

@@ -24,14 +24,14 @@
     <% If changed Then %><p class="notification">The family's <%= If(isTrue("IncomeChanged"), "income", If(isTrue("FamilySizeChanged"), "size", "fee type")) %> changed: <%= ViewData("NOATemplateCountIncomeChange") %> notice template(s) of an income change apply.</p><% End If %>
     <% If Model.ID > 0 Then %>
     <%-- The record's fees, food program eligibility and totals as calculated now, and the notices of its income. --%>
-    <form data-call method="post" action="<%= Url.Action("CalculateFamilyFees", New With {.id = CType(Nothing, Object)}) %>"><%= Html.Hidden("FamilyID", Model.FamilyID, New With {.id = "CalcFamilyID"}) %><%= Html.Hidden("familyIncomeFeeHistoryID", Model.ID) %>
+    <form data-call method="post" action="<%= Url.Action("CalculateFamilyFees", New With {.id = Nothing}) %>"><%= Html.Hidden("FamilyID", Model.FamilyID, New With {.id = "CalcFamilyID"}) %><%= Html.Hidden("familyIncomeFeeHistoryID", Model.ID) %>
         <label>Fee size <input type="text" name="familyFeeSize" /></label> <label>Food program size <input type="text" name="foodProgramSize" /></label> <input type="submit" value="Calculate family fees" />
-        <button type="submit" data-call formaction="<%= Url.Action("CalculateFoodProgramEligibility", New With {.id = CType(Nothing, Object)}) %>">Food program eligibility</button>
-        <button type="submit" data-call formaction="<%= Url.Action("CalculateIncomeTotals", New With {.id = CType(Nothing, Object)}) %>">Income totals</button></form>
-    <form data-call method="get" action="<%= Url.Action("NOATemplateSelection", New With {.id = CType(Nothing, Object)}) %>"><%= Html.Hidden("familyID", Model.FamilyID, New With {.id = "NOAFamilyID"}) %><%= Html.Hidden("NewIncomeRecord", If(first, "True", "False")) %>
+        <button type="submit" data-call formaction="<%= Url.Action("CalculateFoodProgramEligibility", New With {.id = Nothing}) %>">Food program eligibility</button>
+        <button type="submit" data-call formaction="<%= Url.Action("CalculateIncomeTotals", New With {.id = Nothing}) %>">Income totals</button></form>
+    <form data-call method="get" action="<%= Url.Action("NOATemplateSelection", New With {.id = Nothing}) %>"><%= Html.Hidden("familyID", Model.FamilyID, New With {.id = "NOAFamilyID"}) %><%= Html.Hidden("NewIncomeRecord", If(first, "True", "False")) %>
         <label>EffectiveDate <input type="text" name="EffectiveDate" value="<%= If(Model.EffectiveDate = Date.MinValue, "", Model.EffectiveDate.ToShortDateString()) %>" data-required="data-required" /></label> <label>NOACategoryCode <input type="text" name="NOACategoryCode" value="<%= If(first, "05", If(changed, "01", "")) %>" /></label>
         <label>GenerateNOAOption <input type="text" name="GenerateNOAOption" value="1" data-required="data-required" /></label> <input type="submit" value="Notice templates" />
-        <button type="submit" data-call formaction="<%= Url.Action("NOATemplateCount", New With {.id = CType(Nothing, Object)}) %>">Template count</button></form>
+        <button type="submit" data-call formaction="<%= Url.Action("NOATemplateCount", New With {.id = Nothing}) %>">Template count</button></form>
     <p><a href="<%= Url.Action("DisplayReport2", "IncomeCalculationSheetReport", New With {.Area = "Reports", .incomeFeeID = Model.ID}) %>" target="_blank">Income calculation sheet</a></p><% End If %>
     <p><a href="<%= Url.Action("IncomeFee", "Family", New With {.id = Model.FamilyID}) %>">Back to income and fees</a></p>
 </asp:Content>

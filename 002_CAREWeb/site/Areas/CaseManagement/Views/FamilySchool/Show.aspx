@@ -13,12 +13,12 @@
            Dim schedules = "?Header=" & Url.Encode(Model.Name) & "&familySchoolID=" & Model.ID & "&parentId=" & Model.FamilyID %>
     <% If may("FamilySchoolForm", Function(r) r.CanEdit) Then %><p><a href="<%= Url.Action("Edit", New With {.id = Model.ID, .parentId = Model.FamilyID}) %>">Edit</a></p><% End If %>
     <h3>Contacts</h3>
-    <p><a href="<%= Url.Action("Add", "FamilySchoolContact", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>">Add a contact</a></p>
-    <% Html.RenderAction("ListContent", "FamilySchoolContact", New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", "FamilySchoolContact", New With {.id = Nothing, .parentId = Model.ID}) %>">Add a contact</a></p>
+    <% Html.RenderAction("ListContent", "FamilySchoolContact", New With {.id = Nothing, .parentId = Model.ID}) %>
     <% If may("FamilySchoolScheduleForm", Function(r) r.CanView) Then %>
     <h3>Schedules</h3>
     <% If may("FamilySchoolScheduleForm", Function(r) r.CanAdd) Then %><p><a href="<%= Url.Action("Add", "FamilySchoolSchedule") & schedules %>">Add a schedule</a></p><% End If %>
-    <%= Html.Action("ListContent", "FamilySchoolSchedule", New With {.id = CType(Nothing, Object), .familySchoolID = Model.ID, .Header = Model.Name, .parentId = Model.FamilyID}) %>
+    <%= Html.Action("ListContent", "FamilySchoolSchedule", New With {.id = Nothing, .familySchoolID = Model.ID, .Header = Model.Name, .parentId = Model.FamilyID}) %>
     <% End If %>
     <% End If %>
     <% Html.RenderPartial("_BackLink") %>

@@ -33,7 +33,7 @@
     <input type="hidden" name="id" value="<%= c.ID %>" />
     <p>Contact <%= Html.TextBox("ContactName", c.ContactName, New With {.id = "ContactName_" & c.ID}) %> type ID <%= Html.TextBox("ContactTypeID", c.CommTypeID, New With {.id = "ContactTypeID_" & c.ID}) %>
        phone <%= Html.TextBox("PhoneNumber", c.PhoneNumber, New With {.id = "PhoneNumber_" & c.ID}) %> ext. <%= Html.TextBox("Extension", c.Extension, New With {.id = "Extension_" & c.ID}) %>
-       <input type="submit" value="Update contact" /> <button type="submit" data-call formaction="<%= Url.Action("ContactDetails", "FamilyServiceNeed", New With {.id = c.ID, .parentId = CType(Nothing, Object)}) %>">Details</button></p>
+       <input type="submit" value="Update contact" /> <button type="submit" data-call formaction="<%= Url.Action("ContactDetails", "FamilyServiceNeed", New With {.id = c.ID, .parentId = Nothing}) %>">Details</button></p>
 </form>
 <form data-call method="post" action="<%= Url.Action("DeleteDetail", "FamilyServiceNeedContacts", New With {.id = c.ID}) %>"><input type="submit" value="Delete contact" /></form>
 <% Next %>

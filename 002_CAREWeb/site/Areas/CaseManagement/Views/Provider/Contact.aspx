@@ -2,5 +2,5 @@
 <asp:Content ContentPlaceHolderID="MainContent" runat="server">
 <% Html.RenderPartial("_Provider", Model) %>
 <p><a href="<%= Url.Action("Add", "ProviderContact", New With {.parentId = Model.ID}) %>">Add</a></p><% Html.RenderAction("ListContent", "ProviderContact", New With {.parentId = Model.ID}) %>
-<form data-call method="get" action="<%= Url.Action("CellPhoneContacts", "ProviderContact", New With {.id = CType(Nothing, Object), .ProviderID = Model.ID}) %>"><input type="submit" value="Has a cell phone contact?" /></form>
+<form data-call method="get" action="<%= Url.Action("CellPhoneContacts", "ProviderContact", New With {.id = Nothing, .ProviderID = Model.ID}) %>"><input type="submit" value="Has a cell phone contact?" /></form>
 </asp:Content>

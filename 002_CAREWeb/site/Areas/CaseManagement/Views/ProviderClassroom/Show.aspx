@@ -11,10 +11,10 @@
     <% If Not Object.Equals(TempData("IncludeListings"), False) Then
            For Each listing In {"ProviderClassroomTeacher", "ProviderClassroomLogNote"} %>
     <h3><%= If(listing.EndsWith("Teacher"), "Teachers", "Log notes") %></h3>
-    <p><a href="<%= Url.Action("Add", listing, New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>">Add</a></p>
-    <% Html.RenderAction("ListContent", listing, New With {.id = CType(Nothing, Object), .parentId = Model.ID}) %>
+    <p><a href="<%= Url.Action("Add", listing, New With {.id = Nothing, .parentId = Model.ID}) %>">Add</a></p>
+    <% Html.RenderAction("ListContent", listing, New With {.id = Nothing, .parentId = Model.ID}) %>
     <% If listing.EndsWith("Teacher") AndAlso Model.tblClassroomTeachers.Count > 0 Then %>
-    <form data-call method="get" action="<%= Url.Action("TeacherSchedule", listing, New With {.id = CType(Nothing, Object), .parentId = CType(Nothing, Object)}) %>">
+    <form data-call method="get" action="<%= Url.Action("TeacherSchedule", listing, New With {.id = Nothing, .parentId = Nothing}) %>">
         <select name="id"><% For Each t In Model.tblClassroomTeachers %><option value="<%= t.ID %>"><%= Html.Encode(t.FirstName & " " & t.LastName) %></option><% Next %></select>
         <input type="submit" value="Teacher's schedule" />
     </form>

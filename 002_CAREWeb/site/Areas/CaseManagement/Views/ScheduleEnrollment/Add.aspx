@@ -9,7 +9,7 @@
 <table>
 <% ' The rates fill from the chosen rate book row's rates for the rate type and ages (RateBookDetailRate), once all four have a value.
    Dim RateFill = Function(f As String) If({"FullTimeRate", "PartTimeRate", "FullFeeRate"}.Contains(f), New Dictionary(Of String, Object) From {{"data-get", "data-get"}, {"data-key", f},
-       {"data-fill", Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object)})},
+       {"data-fill", Url.Action("RateBookDetailRate", "ScheduleEnrollment", New With {.parentId = Nothing, .ScheduleDetailView = Nothing, .paymentTypeCode = Nothing})},
        {"data-on", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-when", "RateBookDetailID RateTypeID StartAge StopAge"}, {"data-with", "{""RatetypeID"":""RateTypeID""}"}}, New Dictionary(Of String, Object))
    For Each f In {"PaymentTypeID", "ProgramID", "RateTypeID", "StartTime", "StopTime", "Hours", "WeeklyHours", "FullTimeRate", "PartTimeRate", "FullTimeCoPay", "PartTimeCoPay", "FullFeeRate", "RateBookDetailID", "FullFeeRateBookDetailID"} %>
 <%  ' The program starts as that of the schedule's rows (ChildLevelProgramID), else the child's default (DefaultProgram); it is left out where its custom property hides it (ProgramVisibility_CustomProp).
@@ -22,7 +22,7 @@
 <% Next %>
 </table>
 <p><label for="StartAge">Rate book row's ages</label> <input type="text" id="StartAge" name="StartAge" /> <label for="StopAge">to</label> <input type="text" id="StopAge" name="StopAge" />
-   <label for="ProgramFamilyFeeSchedule">Program's family fee schedule</label> <input type="text" id="ProgramFamilyFeeSchedule" readonly="readonly" data-fill="<%= Url.Action("ProgramFamilyFeeSchedule", "Schedule", New With {.id = CType(Nothing, Object)}) %>" data-get="data-get" data-on="ProgramID" data-key="familyFeeSchedule" /></p>
+   <label for="ProgramFamilyFeeSchedule">Program's family fee schedule</label> <input type="text" id="ProgramFamilyFeeSchedule" readonly="readonly" data-fill="<%= Url.Action("ProgramFamilyFeeSchedule", "Schedule", New With {.id = Nothing}) %>" data-get="data-get" data-on="ProgramID" data-key="familyFeeSchedule" /></p>
 <input type="submit" value="Save" />
 </form>
 </asp:Content>

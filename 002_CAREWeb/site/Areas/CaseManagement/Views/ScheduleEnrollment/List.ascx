@@ -21,7 +21,7 @@
 </form>
 <% Html.RenderAction("ScheduleDetailListContent", "ScheduleEnrollment", New With {.parentId = ViewData("parentId"), .paymentTypeCode = ViewData("paymentTypeCode"), .ScheduleDetailView = view}) %>
 <% ' In place: the generation's criteria (fixed and variable rows), the rows' totals, the child's school hours, and the rate book's rates to pick from.
-   Dim A = Function(action As String) Url.Action(action, "ScheduleEnrollment", New With {.parentId = CType(Nothing, Object), .ScheduleDetailView = CType(Nothing, Object), .paymentTypeCode = CType(Nothing, Object), .id = CType(Nothing, Object)})
+   Dim A = Function(action As String) Url.Action(action, "ScheduleEnrollment", New With {.parentId = Nothing, .ScheduleDetailView = Nothing, .paymentTypeCode = Nothing, .id = Nothing})
    Dim Q = Function(action As String, rest As String) A(action) & If(A(action).Contains("?"), "&", "?") & rest %>
 <form data-call method="get" action="<%= A("AutoScheduleCriteria") %>"><input type="hidden" name="scheduleID" value="<%= ViewData("parentId") %>" />
     <% If generate Then %><input type="submit" value="Generate rows (criteria)" />

@@ -5,6 +5,6 @@
     <h2><%= Html.Encode(ViewData("SetupItemDisplay")) %></h2>
     <% Html.RenderPartial("_Search") %>
     <% If id = 0 Then Html.RenderPartial("_Criteria") Else Html.RenderAction("Criteria", New With {.id = id}) %>
-    <% If id <> 0 Then Html.RenderAction("SchoolAndVacationList", New With {.parentId = id, .id = CType(Nothing, Object)}) %>
+    <% If id <> 0 Then Html.RenderAction("SchoolAndVacationList", New With {.parentId = id, .id = Nothing}) %>
     <% Html.RenderAction("ListContent") %>
 </asp:Content>
