@@ -276,7 +276,7 @@ Public Class StatusNoteReportController
                 params.Add(New SqlParameter("@criSortBySpecialist", GetCheckboxValue(form("SortBySpecialist"))))
                 params.Add(New SqlParameter("@criFamilyID", DefaultIfEmpty(FixDataType(form("FamilyID"), 8), DBNull.Value)))
 
-                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), 8), DBNull.Value)))
+                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), SqlDbType.Int), DBNull.Value)))
 
                 ' Set the name of the Active Report and Stored Procedure
                 Report = New FamilyStatusReport
@@ -289,7 +289,7 @@ Public Class StatusNoteReportController
                 params.Add(New SqlParameter("@criSortBySpecialist", GetCheckboxValue(form("SortBySpecialist"))))
                 params.Add(New SqlParameter("@criChildID", DefaultIfEmpty(FixDataType(form("ChildID"), 8), DBNull.Value)))
 
-                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), 8), DBNull.Value)))
+                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), SqlDbType.Int), DBNull.Value)))
 
                 ' Set the name of the Active Report and Stored Procedure
                 Report = New ChildStatusReport
@@ -299,7 +299,7 @@ Public Class StatusNoteReportController
 
                 ' The provider format sends only the provider ID and sort order on top of the shared parameters.
                 params.Add(New SqlParameter("@criProviderID", DefaultIfEmpty(FixDataType(form("ProviderID"), 8), DBNull.Value)))
-                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), 8), DBNull.Value)))
+                params.Add(New SqlParameter("@criSortBy", DefaultIfEmpty(FixDataType(form("SortBy"), SqlDbType.Int), DBNull.Value)))
 
                 ' Set the name of the Active Report and Stored Procedure
                 Report = New ProviderStatusReport
