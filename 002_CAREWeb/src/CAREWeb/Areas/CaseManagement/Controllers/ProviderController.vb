@@ -689,7 +689,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ProviderRepository.UpdateRateBook(provider)
             If RateBookRepository Is Nothing Then RateBookRepository = CAREDataRepository.RateBookRepository
 
-            ViewData("Description") = RateBookRepository.RateBookDetail_Description(CInt(If(provider.RateBookID, 0)), 0)
+            ViewData("Description") = RateBookRepository.RateBookDetail_Description(If(provider.RateBookID, 0), 0)
             If ViewData("Description").Count > 0 Then
                 ViewData("EffectiveDate") = RateBookRepository.RateBook_EffectiveDate(CInt(ViewData("Description")(0).RateBookDetailDescriptionID), provider.RateBookID, 0)
             Else
