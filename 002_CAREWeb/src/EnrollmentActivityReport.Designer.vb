@@ -1302,11 +1302,11 @@ Partial Class EnrollmentActivityReport
     End Sub
 
     Private Sub SetTurnoverTotal(ByVal rate As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal beginning As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal entries As GrapeCity.ActiveReports.SectionReportModel.TextBox, ByVal lefts As GrapeCity.ActiveReports.SectionReportModel.TextBox)
-        Dim b As Double = If(IsNumeric(beginning.Value), CDbl(beginning.Value), 0)
-        Dim en As Double = If(IsNumeric(entries.Value), CDbl(entries.Value), 0)
-        Dim l As Double = If(IsNumeric(lefts.Value), CDbl(lefts.Value), 0)
-        If b > 0 Then
-            rate.Value = (en + l) / b
+        Dim beginningCount As Double = If(IsNumeric(beginning.Value), CDbl(beginning.Value), 0)
+        Dim entryCount As Double = If(IsNumeric(entries.Value), CDbl(entries.Value), 0)
+        Dim leftCount As Double = If(IsNumeric(lefts.Value), CDbl(lefts.Value), 0)
+        If beginningCount > 0 Then
+            rate.Value = (entryCount + leftCount) / beginningCount
         Else
             rate.Value = Nothing
         End If
