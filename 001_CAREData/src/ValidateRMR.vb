@@ -27,19 +27,19 @@ Public Class ValidateRMR
     ''' The provider's ProviderTypeID must have a value, because reading .Value on an empty Nullable
     ''' throws. The result is the list from the detailed overload.
     ''' </summary>
-    Public Function atm(scheduleID As Integer, temp As Boolean)
+    Public Function ValidateRMR(scheduleID As Integer, temp As Boolean)
         Dim schedule As Schedule
         schedule = _ScheduleRepository.Find(scheduleID)
         Dim weeklyHoursRegular As Decimal
         weeklyHoursRegular = _ScheduleRepository.CalculateTotalWeeklyHours(scheduleID, conSpecialNeedCode, True)
         Dim weeklyHoursVacation As Decimal = _ScheduleRepository.CalculateTotalWeeklyHours(scheduleID, conWeekendCode, True)
-        Return atm(scheduleID, schedule.ChildID, schedule.ProviderID, schedule.Provider.ProviderTypeID.Value, schedule.StartDate, schedule.StopDate, weeklyHoursRegular, weeklyHoursVacation, schedule.UseCurrentDate, temp)
+        Return ValidateRMR(scheduleID, schedule.ChildID, schedule.ProviderID, schedule.Provider.ProviderTypeID.Value, schedule.StartDate, schedule.StopDate, weeklyHoursRegular, weeklyHoursVacation, schedule.UseCurrentDate, temp)
     End Function
     ''' <summary>
     ''' The stored procedure does the schedule-level check. Only the first row of its first table
     ''' becomes an RMRException, and an empty result gives an empty list.
     ''' </summary>
-    Public Function atm(scheduleID As Integer, childID As Integer, providerID As Integer, providerTypeID As Integer, startDate As Date?, stopDate As Date?, weeklyHoursRegular As Decimal, weeklyHoursVacation As Decimal, useCurrentDate As Boolean, temp As Boolean) As List(Of RMRException)
+    Public Function ValidateRMR(scheduleID As Integer, childID As Integer, providerID As Integer, providerTypeID As Integer, startDate As Date?, stopDate As Date?, weeklyHoursRegular As Decimal, weeklyHoursVacation As Decimal, useCurrentDate As Boolean, temp As Boolean) As List(Of RMRException)
         Dim sqlParameters(9) As SqlParameter
         sqlParameters(0) = New SqlParameter("@criScheduleID", scheduleID)
         sqlParameters(1) = New SqlParameter("@criChildID", childID)

@@ -1001,7 +1001,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     EWPercent(1)
                     )
             Dim repoRMR As CAREData.ValidateRMR = New CAREData.ValidateRMR(CAREDataRepository.Entities, User.Identity.Name)
-            Dim datarmr As List(Of CAREData.RMRException) = repoRMR.atm(scheduleID, True)
+            Dim datarmr As List(Of CAREData.RMRException) = repoRMR.ValidateRMR(scheduleID, True)
 
             ' When there are no rate exceptions, rmr stays Nothing and Exceptions is serialized as
             ' null rather than an empty array. The Byte counter ranges from 0 to 255.
