@@ -3,7 +3,7 @@ Imports System.Text
 Imports CAREData
 
 ''' <summary>
-''' Report jobs that rest on the section-report engine's order of events and its TextBox Text/Value: each posts its
+''' Reports that rest on the section-report engine's order of events and its TextBox Text/Value: each posts its
 ''' criteria form over HTTP and reads its own rows (ReportsAData.sql, under a unique tag) back from the PDF.
 ''' </summary>
 <Collection("Site")>

@@ -5,7 +5,7 @@ Imports System.Text.RegularExpressions
 Imports CAREData
 
 ''' <summary>
-''' Report jobs J091–J120 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' Reports over HTTP on the started site: each test posts a report's criteria form and reads its own
 ''' rows (ReportsAData.sql, under a unique tag) back from the file that comes back (the PDF stand-in writes each text
 ''' as "(text) Tj"); then the calculations that the report procedures carry.
 ''' </summary>
@@ -65,7 +65,7 @@ Public Class ReportsATests
         Assert.DoesNotContain("Payee " & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"MinimumPayment", "5000"}).ToArray()))
     End Sub
 
-    ''' <summary>J091/J092: the forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none;
+    ''' <summary>The 1099 forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none;
     ''' the export's empty leading fields keep their commas.</summary>
     <Fact>
     Public Sub J091_J092_TheFormsAsTheyComePrintAndExport()
@@ -106,7 +106,7 @@ Public Class ReportsATests
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "12/31/2026", "StopDate", "01/01/2026"))
     End Sub
 
-    ''' <summary>J094: the hours per child are read from the attendance submitted (moved to the history) as from the working one; row 2b
+    ''' <summary>The ACF700's hours per child are read from the attendance submitted (moved to the history) as from the working one; row 2b
     ''' counts children, not amounts.</summary>
     <Fact>
     Public Sub J094_ACF700_HoursOfSubmittedAttendance()
@@ -299,7 +299,7 @@ Public Class ReportsATests
         AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString()), "Kid" & T & ", Kim", "Received " & T)
     End Sub
 
-    ''' <summary>Issue 90: the provider's payment technician is a specialist (the criteria's list): the status prints the specialist's name.</summary>
+    ''' <summary>The provider's payment technician is a specialist (the criteria's list): the status prints the specialist's name.</summary>
     <Fact>
     Public Sub J109_TheStatusPrintsThePaymentTechniciansName()
         Dim spec = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'").ToString()
@@ -365,7 +365,7 @@ Public Class ReportsATests
         End Try
     End Sub
 
-    ''' <summary>Issue 81: the child's March sheets in the layout that TimeSheetReportFormat chooses.</summary>
+    ''' <summary>The child's March sheets in the layout that TimeSheetReportFormat chooses.</summary>
     Private Function MarchSheets(format As String) As String
         Dim file As String = Nothing
         ChildProviderData.WithOption("TimeSheetReportFormat", format,
@@ -374,14 +374,14 @@ Public Class ReportsATests
         Return file
     End Function
 
-    ''' <summary>Issue 81: NORRARA takes the logo of the row's agency from the agencies' images: it prints on the seed's agency,
+    ''' <summary>NORRARA takes the logo of the row's agency from the agencies' images: it prints on the seed's agency,
     ''' whose image row the seed holds as the Agency screen saves it.</summary>
     <Fact>
     Public Sub J108_TheLogoLayoutPrintsOnTheSeedsAgency()
         AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
     End Sub
 
-    ''' <summary>Issue 90: NORRARA and ZalveVex print after the Agency screen's "Remove logo" (the agency's image row kept without its image).</summary>
+    ''' <summary>NORRARA and ZalveVex print after the Agency screen's "Remove logo" (the agency's image row kept without its image).</summary>
     <Fact>
     Public Sub J108_TheLogoLayoutsPrintAfterTheLogoIsRemoved()
         CallForm(Site, Page("/Setup/Agency/Edit/1"), "DeleteLogo?FileName=Filepath")
@@ -393,7 +393,7 @@ Public Class ReportsATests
         End Try
     End Sub
 
-    ''' <summary>Issue 81: ZENLELIX prints the sheet of a schedule without a stop date, without the line that the referral ends.</summary>
+    ''' <summary>ZENLELIX prints the sheet of a schedule without a stop date, without the line that the referral ends.</summary>
     <Fact>
     Public Sub J108_ZenlelixPrintsAScheduleWithoutAStopDate()
         Sql("UPDATE ""tblSchedule"" SET ""StopDate"" = NULL WHERE ""ScheduleID"" = " & Sch)
@@ -402,7 +402,7 @@ Public Class ReportsATests
         Assert.DoesNotContain("THIS REFERRAL WILL END ON", file)
     End Sub
 
-    ''' <summary>Issue 81: the layouts that print a sheet a row get a row a sheet, so the child's March prints once, not once a day:
+    ''' <summary>The layouts that print a sheet a row get a row a sheet, so the child's March prints once, not once a day:
     ''' ZENLELIX (srptTimeSheet_Calendar, with Calendar and BrileBex) and SELVITOR (srptTimeSheet_SELVITOR, with GARBEMEX).</summary>
     <Theory>
     <InlineData("12", "Kim Kid{T}")>
@@ -411,7 +411,7 @@ Public Class ReportsATests
         Assert.Equal(1, Regex.Matches(MarchSheets(format), "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)
     End Sub
 
-    ''' <summary>Issue 96: the standard sheet prints the care times of the schedule's regular (01) and vacation (02) lines under the weekdays
+    ''' <summary>The standard sheet prints the care times of the schedule's regular (01) and vacation (02) lines under the weekdays
     ''' they cover (the stand-in wraps "7:00 AM - 3:30 PM" in its cell), and SyneTor's the schedule's memo.</summary>
     <Fact>
     Public Sub J108_TheSheetsPrintTheRegularAndVacationTimesAndTheMemo()

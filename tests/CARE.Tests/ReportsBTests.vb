@@ -3,7 +3,7 @@ Imports System.Text
 Imports CAREData
 
 ''' <summary>
-''' Report jobs J121–J150 over HTTP on the started site: each test posts a report's criteria form and reads its own rows
+''' Reports over HTTP on the started site: each test posts a report's criteria form and reads its own rows
 ''' (ReportsAData.sql and ReportsBData.sql under a unique tag) back from the file that comes back (the PDF stand-in writes
 ''' each text as "(text) Tj"); then the calculations that the report procedures carry.
 ''' </summary>

@@ -4,7 +4,7 @@ Imports CAREData
 Imports OfficeOpenXml
 
 ''' <summary>
-''' Report jobs J151–J180 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' Reports over HTTP on the started site: each test posts a report's criteria form and reads its own
 ''' rows (ReportsCData.sql, under a unique tag) back from the file that comes back (the PDF stand-in writes each text
 ''' as "(text) Tj"); then the calculations that the report procedures carry.
 ''' </summary>
@@ -340,7 +340,7 @@ Public Class ReportsCTests
         CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FoodProgramEligibilityReport"), "ModifyHeader", "id", "0"), "SaveHeader", "AgencyName", "Header " & T)
         Assert.Contains("value=""Header " & T & """", CallForm(Site, Site.GetPage("/Reports/FoodProgramEligibilityReport"), "ModifyHeader", "id", "0"))
     End Sub
-    ''' <summary>J176: a family that no eligibility band matches (off cash aid, its food program eligibility waived) prints on the standard layout.</summary>
+    ''' <summary>A family that no eligibility band matches (off cash aid, its food program eligibility waived) prints on the standard layout.</summary>
     <Fact>
     Public Sub J176_AFamilyNoBandMatchesIsPrintedOnTheStandardLayout()
         Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam & "; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""WaiveFoodProgramEligibility"" = true WHERE ""FamilyID"" = " & Fam)

@@ -1,4 +1,4 @@
--- Rows the report tests J181–J212 (ReportsDTests.vb) add to ReportsAData.sql's world under the same tag __T__: a log
+-- Rows the report tests of ReportsDTests.vb add to ReportsAData.sql's world under the same tag __T__: a log
 -- note and two non-operational days of the provider, its GAIN number, license, maximum (4) and e-mail, an RMR alert,
 -- a direct deposit notification of two lines, the family's case number, a pending application (status PD__T__)
 -- received 2026-01-05 and completed 2026-01-25, the child's status (Enrolled __T__), GEARS ID, physician and two polio doses, a food program

@@ -3,7 +3,7 @@ Imports System.Text
 Imports CAREData
 
 ''' <summary>
-''' Report jobs J181–J212 over HTTP on the started site: each test posts a report's criteria form and reads its own
+''' Reports over HTTP on the started site: each test posts a report's criteria form and reads its own
 ''' rows back from the file (the PDF stand-in writes each text as "(text) Tj"). The rows are ReportsAData.sql's world
 ''' with ReportsDData.sql's additions, under a unique tag; then the calculations the report procedures carry.
 ''' </summary>

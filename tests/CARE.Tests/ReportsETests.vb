@@ -3,7 +3,7 @@ Imports System.Text
 Imports CAREData
 
 ''' <summary>
-''' Report jobs J213–J243 over HTTP on the started site: each test posts a report's criteria form and reads its own rows
+''' Reports over HTTP on the started site: each test posts a report's criteria form and reads its own rows
 ''' (ReportsAData.sql and ReportsEData.sql under a unique tag) back from the file that comes back (the PDF stand-in writes
 ''' each text as "(text) Tj"); then the calculations that the report procedures carry.
 ''' </summary>
@@ -370,7 +370,7 @@ Public Class ReportsETests
         Next
     End Sub
 
-    ''' <summary>Issue 83: vouchers of lines paid 1,234.56 and 456.78 (25.50 a line where a voucher has more), their checks printed in
+    ''' <summary>Vouchers of lines paid 1,234.56 and 456.78 (25.50 a line where a voucher has more), their checks printed in
     ''' the layout of a CheckFormat: "text=n" is how many times each text prints.</summary>
     <Theory>
     <InlineData(6, 2, 1, "", "CHECK:=2")>
