@@ -38,7 +38,7 @@ Public Class ReportEngineJobTests
 
     ' ReportStart reads the first record's UserName; DataInitialize adds the FamilyName that FetchData fills.
     <Fact>
-    Public Sub J118_CashReceiptRegisterByFamilyAndByProgram()
+    Public Sub CashReceiptRegisterByFamilyAndByProgram()
         Assert.Contains("(Pat Fam" & T & ") Tj", Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "0", "SortBy", "1"))
         Dim byProgram = Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "0", "SortBy", "2")
         Assert.Contains("(Program " & T & ") Tj", byProgram)
@@ -48,7 +48,7 @@ Public Class ReportEngineJobTests
     ' The month labels are fields that ReportStart fills before DataInitialize adds them. The family is in a division of
     ' its own, so the Stage 3 payments are its own.
     <Fact>
-    Public Sub J115_CalWORKsCaseload()
+    Public Sub CalWORKsCaseloadPrintsTheMonthLabelsAndPayments()
         Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
         Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""PrimaryLastName"" = 'Fam" & T & "'")
         Dim file = Report("/Reports/CalWORKsCaseloadReport/DisplayReport", "DivisionID", div.ToString(), "Year", "2026", "Month", "2")
@@ -59,7 +59,7 @@ Public Class ReportEngineJobTests
 
     ' The worksheet counts its children in hidden text boxes whose designer text is not their value.
     <Fact>
-    Public Sub J099_AnnualImmunizationWorksheet()
+    Public Sub AnnualImmunizationWorksheetTotalsItsChildOnOnePage()
         Dim prov = Sql("SELECT ""ProviderID"" FROM ""tblProvider"" WHERE ""ProviderName"" = 'Provider " & T & "'").ToString()
         Dim file = Report("/Reports/AnnualImmunizationReport/DisplayReport", "DivisionID", "0", "ProviderID", prov, "StartDate", "01/01/2026",
                           "StopDate", "12/31/2026", "ReportFormat", "2")

@@ -56,7 +56,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J091_J092_1099FormsAndTextExport()
+    Public Sub The1099FormsPrintAndExportThePayee()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "01/01/2026", "StopDate", "12/31/2026", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
         AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T, "1234.5600", "99-" & T)
         Assert.Contains("Payee " & T & ",AP" & T, Report("/Reports/_1099NECReport/DisplayReport", criteria.Concat({"isExcelExport", "1"}).ToArray()))
@@ -68,7 +68,7 @@ Public Class ReportsATests
     ''' <summary>The 1099 forms as they come (the minimum and the dates empty) print and export the provider: an empty minimum is none;
     ''' the export's empty leading fields keep their commas.</summary>
     <Fact>
-    Public Sub J091_J092_TheFormsAsTheyComePrintAndExport()
+    Public Sub The1099FormsAsTheyComePrintAndExport()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "MinimumPayment", "", "StartDate", "", "StopDate", "", "PaymentSource", "1", "DataSource", "1", "PrintAddress", "1"}
         AssertPdf(Report("/Reports/_1099MISCReport/DisplayReport", criteria), "Payee " & T)
         AssertPdf(Report("/Reports/_1099NECReport/DisplayReport", criteria), "Payee " & T)
@@ -91,13 +91,13 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J093_AccrualSummary()
+    Public Sub AccrualSummaryPrintsTheProgramsPayments()
         AssertPdf(Report("/Reports/AccrualSummaryReport/DisplayReport", "DivisionID", "0", "Year", "2026", "Month", "3", "ProgramID", Prog.ToString()),
                   "Program " & T, "1234.5600")
     End Sub
 
     <Fact>
-    Public Sub J094_ACF700_AndItsDateChecks()
+    Public Sub ACF700_AndItsDateChecks()
         AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "12/31/2026"), "Children served")
         ' The dates and the division posted select the payments: none in 2019, none in a division that has none.
         AssertPdf(Report("/Reports/ACF700Report/DisplayReport", "DivisionID", "1", "StartDate", "01/01/2019", "StopDate", "12/31/2019"), "There is no data for the criteria you entered for this report.")
@@ -109,7 +109,7 @@ Public Class ReportsATests
     ''' <summary>The ACF700's hours per child are read from the attendance submitted (moved to the history) as from the working one; row 2b
     ''' counts children, not amounts.</summary>
     <Fact>
-    Public Sub J094_ACF700_HoursOfSubmittedAttendance()
+    Public Sub ACF700_HoursOfSubmittedAttendance()
         ' The family in a division of its own, its provider a child's home (H); February's 13 hours submitted.
         Dim division = Sql("WITH d AS (INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""), " &
                            "t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Home " & T & "', 'H', false) RETURNING ""ProviderTypeID""), " &
@@ -123,7 +123,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J095_J102_J110_J112_AttendanceCounts()
+    Public Sub AttendanceReportsPrintTheChildsCounts()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString(), "DataSource", "1"}
         AssertPdf(Report("/Reports/ADAComplianceReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "P" & T)
         AssertPdf(Report("/Reports/AttendanceBreakdownReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T)
@@ -137,7 +137,7 @@ Public Class ReportsATests
     ''' April 2026 entered on the attendance screen: hers submitted with an excused and an unexcused absence, his left
     ''' working with an excused absence whose hours stayed (the logic check keeps it from being submitted).</summary>
     <Fact>
-    Public Sub J095_J110_DaysAreTheSchedulesAndAbsencesEnteredOnTheAttendanceScreenCount()
+    Public Sub DaysAreTheSchedulesAndAbsencesEnteredOnTheAttendanceScreenCount()
         Dim mia = ChildProviderData.NewChild(Site, Fam, "Mia" & T)
         Dim schedule = ChildProviderData.NewSchedule(Site, mia, Prov, "01/01/2026")
         Dim route = "/CaseManagement/Schedule/" & schedule & "/Enrollment/"
@@ -167,14 +167,14 @@ Public Class ReportsATests
     End Function
 
     <Fact>
-    Public Sub J096_AdmissionAgreementLayouts()
+    Public Sub AdmissionAgreementPrintsInEachLayout()
         For Each layout In {"1", "2", "3"}
             AssertPdf(Report("/Reports/AdmissionAgreementReport/DisplayReport", "ScheduleID", Sch.ToString(), "ReportFormat", layout), "Kim Kid" & T, "Provider " & T)
         Next
     End Sub
 
     <Fact>
-    Public Sub J097_J113_J114_SetupListings()
+    Public Sub SetupListingsPrintTheirRows()
         For Each listing In {"AgencyReport", "BankAccountReport", "BillingCategoryReport"}
             Assert.Contains("action=""/Reports/" & listing & "/DisplayReport""", Page("/Reports/" & listing))
         Next
@@ -184,20 +184,20 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J098_AgencyVoucherSummaryExport()
+    Public Sub AgencyVoucherSummaryExportHoldsTheProvidersTotals()
         Assert.Contains("name=""FiscalStartDate"" value=""07/01/2026", Page("/Reports/AgencyVoucherSummaryReport"))
         Assert.Contains("Provider " & T & ",1,1,1234.5600,1234.5600", Report("/Reports/AgencyVoucherSummaryReport/Export", "DivisionID", "0", "ProviderID", Prov.ToString(),
             "ReportDate", "06/30/2026", "FiscalStartDate", "07/01/2025", "FiscalStopDate", "06/30/2026", "isExcelExport", "1"))
     End Sub
 
     <Fact>
-    Public Sub J099_AnnualImmunization()
+    Public Sub AnnualImmunizationPrintsTheProvider()
         AssertPdf(Report("/Reports/AnnualImmunizationReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "01/01/2026",
                          "StopDate", "12/31/2026", "ReportFormat", "1"), "Provider " & T, "Town" & T)
     End Sub
 
     <Fact>
-    Public Sub J100_J101_FamilyFeeAgingAndLedger()
+    Public Sub FamilyFeeAgingAndLedgerPrintTheFamily()
         ' A payment plan of two installments (sfrmFamily_subPaymentPlan_InvoiceBalance, as the plan screens post it).
         Sql("SELECT ""sfrmFamily_subPaymentPlan_InvoiceBalance""(" & Fam & ", " & Fam & ", '2026-05-01', '2026-05-01', '', 2, 60, 1)")
         AssertPdf(Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026"), "Fam" & T & ", Pat")
@@ -208,7 +208,7 @@ Public Class ReportsATests
 
     ''' <summary>The aging's Language choice goes by the family's document language, as the bulk notices made from it print.</summary>
     <Fact>
-    Public Sub J100_AgingLanguageIsTheDocumentLanguage()
+    Public Sub AgingLanguageIsTheDocumentLanguage()
         Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = (SELECT ""NativeLanguageID"" FROM ""tlkpNativeLanguage"" WHERE ""NativeLanguage"" = 'Spanish' LIMIT 1) WHERE ""FamilyID"" = " & Fam)
         AssertPdf(Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026", "Language", "1"), "Fam" & T & ", Pat")
         Assert.DoesNotContain("Fam" & T, Report("/Reports/ARAgingReport/DisplayReport", "DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026", "Language", "0"))
@@ -221,7 +221,7 @@ Public Class ReportsATests
     End Function
 
     <Fact>
-    Public Sub J100_AgingCountsTheFamiliesThatTheCriteriaSelect()
+    Public Sub AgingCountsTheFamiliesThatTheCriteriaSelect()
         ' A second family with an invoice, under our specialist: one family for our family, two for the specialist.
         Dim other = SecondFamily()
         Sql("UPDATE ""tlnkFamilySpecialist"" SET ""SpecialistID"" = (SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "') WHERE ""FamilyID"" = " & other)
@@ -233,7 +233,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J100_TheAgingsExportButtonExportsTheFamily()
+    Public Sub TheAgingsExportButtonExportsTheFamily()
         Dim export = Regex.Match(Page("/Reports/ARAgingReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
         Dim file = Site.FetchBytes(Site.Cookies, export, SiteFixture.Form("DivisionID", "0", "FamilyID", Fam.ToString(), "EffectiveDate", "06/01/2026"))
         Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(file))
@@ -242,14 +242,14 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J103_J104_AttendanceEnrollmentAndExceptions()
+    Public Sub AttendanceEnrollmentAndExceptionsPrintTheChild()
         Dim criteria = {"DivisionID", "0", "StartDate", "02/01/2026", "StopDate", "02/28/2026", "ProviderID", Prov.ToString()}
         AssertPdf(Report("/Reports/AttendanceEnrollmentReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Ill", "-3.0000")
         AssertPdf(Report("/Reports/AttendanceExceptionReport/DisplayReport", criteria.Concat({"ManualEntriesFrom", "1"}).ToArray()), "Kid" & T & ", Kim", "True")
     End Sub
 
     <Fact>
-    Public Sub J105_AttendanceHistory()
+    Public Sub AttendanceHistoryPrintsItsDaysAndCalculation()
         Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "02/28/2026"}
         AssertPdf(Report("/Reports/AttendanceHistoryReport/DisplayReport", criteria), "Kid" & T & ", Kim", "Room " & T, "5.0000")
         Dim payment = Report("/Reports/AttendanceHistoryReport/DisplayReport_ProviderPayment", criteria)
@@ -261,7 +261,7 @@ Public Class ReportsATests
     ''' <summary>April submitted on the attendance screen, 8 hours a weekday but an absence on the 8th: the payment entry
     ''' calendar shows its hours, for the month and to the 10th.</summary>
     <Fact>
-    Public Sub J105_PaymentEntryCalendarShowsSubmittedAttendance()
+    Public Sub PaymentEntryCalendarShowsSubmittedAttendance()
         Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill'")
         AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0)
         Dim criteria = {"ChildID", Kid.ToString(), "ProviderID", Prov.ToString(), "StartDate", "04/01/2026", "StopDate", "04/30/2026"}
@@ -273,7 +273,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J105_ThePaymentEntrysAttendancePagePrintsItsHistory()
+    Public Sub ThePaymentEntrysAttendancePagePrintsItsHistory()
         Dim form = Regex.Match(Page($"/ProviderPayment/ProviderPaymentEntry/Attendance?childID={Kid}&providerID={Prov}&startDate=02/01/2026&stopDate=02/28/2026&setDefault=true"),
                                "<form method=""post"" action=""([^""]+DisplayReport_ProviderPayment)""[\s\S]*?</form>")
         Dim fields = Regex.Matches(form.Value, "name=""(\w+)"" value=""([^""]*)""").Cast(Of Match)().SelectMany(Function(m) {m.Groups(1).Value, Net.WebUtility.HtmlDecode(m.Groups(2).Value)})
@@ -281,34 +281,34 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J105_TheAttendanceHistoryShownPrintsItsHistory()
+    Public Sub TheAttendanceHistoryShownPrintsItsHistory()
         Dim shown = CallForm(Site, Page("/AttendanceTracking/AttendanceHistory?AttendanceView=1"), "ShowDetail", "ChildID", Kid.ToString(), "ProviderID", Prov.ToString(),
                              "StartDate", "02/01/2026", "StopDate", "02/28/2026")
         AssertPdf(CallForm(Site, shown, "AttendanceHistoryReport/DisplayReport"), "Kid" & T & ", Kim", "Room " & T, "5.0000")
     End Sub
 
     <Fact>
-    Public Sub J106_AttendanceHoursByMonth()
+    Public Sub AttendanceHoursByMonthPrintsTheMonthsHours()
         AssertPdf(Report("/Reports/AttendanceHoursByMonthReport/DisplayReport", "StartDate", "01/01/2026", "StopDate", "03/31/2026", "SortGroupBy", "1",
                          "FamilyID", Fam.ToString()), "Fam" & T & ", Pat", "02/2026", "13.0000", "6.50")
     End Sub
 
     <Fact>
-    Public Sub J107_J109_AttendanceSheetBatchesAndStatus()
+    Public Sub AttendanceSheetBatchesAndStatusPrintTheReceivedSheet()
         AssertPdf(Report("/Reports/AttendanceSheetBatchReport/DisplayReport", "TimeSheetControlNumber", Ctl.ToString(), "DivisionID", "0"), "Kid" & T & ", Kim", "Received " & T)
         AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString()), "Kid" & T & ", Kim", "Received " & T)
     End Sub
 
     ''' <summary>The provider's payment technician is a specialist (the criteria's list): the status prints the specialist's name.</summary>
     <Fact>
-    Public Sub J109_TheStatusPrintsThePaymentTechniciansName()
+    Public Sub TheStatusPrintsThePaymentTechniciansName()
         Dim spec = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'").ToString()
         Sql("UPDATE ""tblProvider"" SET ""PaymentTechnician"" = " & spec & " WHERE ""ProviderID"" = " & Prov)
         AssertPdf(Report("/Reports/AttendanceSheetStatusReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "PaymentTechnicianIDList", spec), "Sam Spec" & T)
     End Sub
 
     <Fact>
-    Public Sub J108_AttendanceSheetsAndCounts()
+    Public Sub AttendanceSheetsPrintAndCountTheirMonths()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
         AssertPdf(Report("/Reports/AttendanceSheetReport/DisplayReport", criteria), "Kid" & T & ", Kim", "March 2026", "April 2026")
         Assert.Contains("""count"":2", Report("/Reports/AttendanceSheetReport/Count", criteria))
@@ -318,14 +318,14 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J108_TheSheetsPageOpensTheCountByProviderPage()
+    Public Sub TheSheetsPageOpensTheCountByProviderPage()
         Dim counts = CallForm(Site, Page("/Reports/AttendanceSheetReport"), "/CountByProvider", "TALREVANFormatID", "0")
         AssertPdf(CallForm(Site, counts, "PrintCountByProviderReport", "ProviderID", Prov.ToString(), "StartDate", "02/01/2026", "StopDate", "04/30/2026",
                            "IncludePreviouslyPrintedAttendanceSheets", "true"), "Provider " & T, "3")
     End Sub
 
     <Fact>
-    Public Sub J108_AgencyLayoutsAndTextExport()
+    Public Sub AttendanceSheetAgencyLayoutsAndTextExport()
         Dim criteria = {"DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "03/02/2026", "StopDate", "04/30/2026", "DueDate", "05/05/2026"}
         Dim before = Sql("SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = 'TimeSheetReportFormat'")
         Try
@@ -348,7 +348,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J108_TheClassroomSheetsPrintEachDayOnce()
+    Public Sub TheClassroomSheetsPrintEachDayOnce()
         ' A second classroom of the provider with Kid's schedule on 30 and 31 December: CCC's layout nests the day outermost.
         Dim room = Sql("INSERT INTO ""tblClassroom"" (""ProviderID"", ""ClassName"", ""MentalHealthCare"") VALUES (" & Prov & ", 'Room " & T & " b', false) RETURNING ""ClassroomID""")
         Sql("INSERT INTO ""tblSchedule"" SELECT (jsonb_populate_record(s, jsonb_build_object('ScheduleID', (SELECT max(""ScheduleID"") + 1 FROM ""tblSchedule""), 'ClassroomID', " & room.ToString() &
@@ -377,13 +377,13 @@ Public Class ReportsATests
     ''' <summary>NORRARA takes the logo of the row's agency from the agencies' images: it prints on the seed's agency,
     ''' whose image row the seed holds as the Agency screen saves it.</summary>
     <Fact>
-    Public Sub J108_TheLogoLayoutPrintsOnTheSeedsAgency()
+    Public Sub TheLogoLayoutPrintsOnTheSeedsAgency()
         AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
     End Sub
 
     ''' <summary>NORRARA and ZalveVex print after the Agency screen's "Remove logo" (the agency's image row kept without its image).</summary>
     <Fact>
-    Public Sub J108_TheLogoLayoutsPrintAfterTheLogoIsRemoved()
+    Public Sub TheLogoLayoutsPrintAfterTheLogoIsRemoved()
         CallForm(Site, Page("/Setup/Agency/Edit/1"), "DeleteLogo?FileName=Filepath")
         Try
             AssertPdf(MarchSheets("49"), "Kid" & T & ", Kim")
@@ -395,7 +395,7 @@ Public Class ReportsATests
 
     ''' <summary>ZENLELIX prints the sheet of a schedule without a stop date, without the line that the referral ends.</summary>
     <Fact>
-    Public Sub J108_ZenlelixPrintsAScheduleWithoutAStopDate()
+    Public Sub ZenlelixPrintsAScheduleWithoutAStopDate()
         Sql("UPDATE ""tblSchedule"" SET ""StopDate"" = NULL WHERE ""ScheduleID"" = " & Sch)
         Dim file = MarchSheets("12")
         AssertPdf(file, "Kim Kid" & T)
@@ -407,14 +407,14 @@ Public Class ReportsATests
     <Theory>
     <InlineData("12", "Kim Kid{T}")>
     <InlineData("4", "Town{T}, CA 95000")>
-    Public Sub J108_TheSheetLayoutsPrintEachSheetOnce(format As String, text As String)
+    Public Sub TheSheetLayoutsPrintEachSheetOnce(format As String, text As String)
         Assert.Equal(1, Regex.Matches(MarchSheets(format), "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)
     End Sub
 
     ''' <summary>The standard sheet prints the care times of the schedule's regular (01) and vacation (02) lines under the weekdays
     ''' they cover (the stand-in wraps "7:00 AM - 3:30 PM" in its cell), and SyneTor's the schedule's memo.</summary>
     <Fact>
-    Public Sub J108_TheSheetsPrintTheRegularAndVacationTimesAndTheMemo()
+    Public Sub TheSheetsPrintTheRegularAndVacationTimesAndTheMemo()
         Sql("WITH l AS (INSERT INTO ""tblScheduleDetail"" (""ScheduleID"", ""PaymentTypeID"", ""ProgramID"", ""Hours"", ""StartTime"", ""StopTime"", ""Variable"", ""Evening"", ""Weekend"", " &
             """Breakfast"", ""Lunch"", ""Snack"", ""Dinner"", ""FixedFee"") SELECT " & Sch & ", ""PaymentTypeID"", " & Prog & ", 8, a, b, false, false, false, false, false, false, false, false " &
             "FROM ""tlkpPaymentType"" JOIN (VALUES ('01', timestamp '2026-01-01 07:00', timestamp '2026-01-01 15:30'), ('02', '2026-01-01 08:00', '2026-01-01 17:00')) v(c, a, b) " &
@@ -432,7 +432,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J108_TheCriteriaFillTheDueDateAndTheProgramGroupsFormat()
+    Public Sub TheSheetsCriteriaFillTheDueDateAndTheProgramGroupsFormat()
         Dim screen = Page("/Reports/AttendanceSheetReport")
         Dim fill = Function(field As String) Regex.Match(screen, "data-fill=""([^""]+)""[^>]*data-on=""" & field & """").Groups(1).Value
         Assert.Contains("""dueDate"":""5/5/2026""", Page(fill("StopDate") & "?StopDate=04/30/2026"))
@@ -440,7 +440,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J111_AuditLog()
+    Public Sub AuditLogPrintsAndCountsTheProvidersEntry()
         Dim file = Report("/Reports/AuditLogReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "StartDate", "02/02/2026", "StopDate", "02/02/2026")
         AssertPdf(file, "Changed " & T)
         ' The provider's one entry (of no item) is counted.
@@ -448,34 +448,34 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J111_TheItemsListIsTheCategorys()
+    Public Sub TheItemsListIsTheCategorys()
         Dim fill = Regex.Match(Page("/Reports/AuditLogReport"), "data-fill=""([^""]+)""[^>]*data-on=""AuditLogCategoryID""").Groups(1).Value
         Dim category = Sql("SELECT ""AuditLogCategoryID"" FROM ""tlkpAuditLogCategory"" WHERE ""AuditLogCategory"" = 'Category " & T & "'")
         Assert.Contains("""name"":""Item " & T & """", Page(fill & "?CategoryID=" & category))
     End Sub
 
     <Fact>
-    Public Sub J115_J116_CalWORKsDetailAndExpiration()
+    Public Sub CalWORKsDetailAndExpirationPrintTheFamily()
         AssertPdf(Report("/Reports/CalWORKsCaseloadReport/DisplayDetailReport", "DivisionID", "1", "Year", "2026", "Month", "2", "DetailCheck2", "true"), "Kid" & T & ", Kim", "Stage 3")
         AssertPdf(Report("/Reports/CalWORKsExpirationReport/DisplayReport", "DivisionID", "0", "CalWORKsStageID", "3", "Year", "2026", "Month", "2", "TerminationStatus", "2"),
                   "Fam" & T & ", Pat")
     End Sub
 
     <Fact>
-    Public Sub J115_TheCaseloadsHeaderIsEditedFromItsPage()
+    Public Sub TheCalWORKsCaseloadsHeaderIsEditedFromItsPage()
         Dim header = CallForm(Site, Page("/Reports/CalWORKsCaseloadReport"), "ModifyHeader", "id", "1")
         Assert.Contains("value=""Analyst " & T & """", CallForm(Site, header, "SaveHeader", "CalWORKsAnalyst", "Analyst " & T, "AgencyName", "Agency " & T))
         Assert.Contains("value=""Analyst " & T & """", CallForm(Site, Page("/Reports/CalWORKsCaseloadReport"), "ModifyHeader", "id", "1"))
     End Sub
 
     <Fact>
-    Public Sub J117_Caseload()
+    Public Sub CaseloadPrintsTheChildFamilyAndProgram()
         AssertPdf(Report("/Reports/CaseloadReport/DisplayReport", "DivisionID", "0", "ProviderID", Prov.ToString(), "GroupBy", "2", "ShowChildren", "true"),
                   "Kid" & T & ", Kim", "Fam" & T & ", Pat", "Program " & T)
     End Sub
 
     <Fact>
-    Public Sub J117_CaseloadCountsTheFamiliesOfEachGroupAndOfTheReport()
+    Public Sub CaseloadCountsTheFamiliesOfEachGroupAndOfTheReport()
         ' A second family's child at our provider, in a program of its own: two families in the provider's group, one in each program's.
         Dim other = SecondFamily()
         Sql("UPDATE ""tblSchedule"" SET ""ProviderID"" = " & Prov & " WHERE ""ChildID"" IN (SELECT ""ChildID"" FROM ""tblChild"" WHERE ""FamilyID"" = " & other & ")")
@@ -486,7 +486,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J118_CashReceiptRegister()
+    Public Sub CashReceiptRegisterPrintsTheReceiptAndItsAmount()
         Dim file = Report("/Reports/CashReceiptRegisterReport/DisplayReport", "DivisionID", "0", "Format", "1")
         AssertPdf(file, "Pat Fam" & T, "Invoice " & Sql("SELECT min(""InvoiceID"") FROM ""tblARLedger"" WHERE ""FamilyID"" = " & Fam) & " Receipt " & T)
         ' The receipt's amount box: the 40 it applied, beside its date.
@@ -495,7 +495,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J118_TheReceiptsPagePrintsTheRegisterWhenItHasDataAndItsExceptions()
+    Public Sub TheReceiptsPagePrintsTheRegisterWhenItHasDataAndItsExceptions()
         Dim screen = Page("/FamilyFee/CashReceiptEntry/Print?UserID=0")
         Dim register = Regex.Match(screen, "action=""([^""]+CashReceiptRegisterReport/DisplayReport)""").Groups(1).Value
         Dim hasData = Regex.Match(screen, """url"":""([^""]+)""[^>]*There are no cash receipts").Groups(1).Value
@@ -507,7 +507,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J119_J120_CCB18DetailAndCD9400()
+    Public Sub CCB18DetailAndCD9400PrintWithTheirHeaders()
         ' The year and month that both forms parse are refused empty on the page.
         Assert.Equal(2, Regex.Matches(Page("/Reports/CCB18Report"), "name=""Month"" data-required=""data-required""").Count)
         AssertPdf(Report("/Reports/CCB18Report/DisplayDetailReport", "DivisionID", "0", "Year", "2026", "Month", "2", "DetailCheck1", "true"), "Kid" & T & ", Kim")
@@ -523,7 +523,7 @@ Public Class ReportsATests
     End Sub
 
     <Fact>
-    Public Sub J119_CCB18PrintsTheMonthsCounts()
+    Public Sub CCB18PrintsTheMonthsCounts()
         ' The family alone in a division of its own: one child and one family served in February 2026, none a year before.
         Dim division = Sql("INSERT INTO ""tlkpDivision"" (""DivisionID"", ""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") " &
                            "SELECT max(""DivisionID"") + 1, 'D', 'Division " & T & "', false, false FROM ""tlkpDivision"" RETURNING ""DivisionID""").ToString()
@@ -595,7 +595,7 @@ Public Class ReportsATests
     <InlineData("AttendanceSheetReport/DisplayReport", "StartDate|03/01/2026|StopDate|04/30/2026|DueDate|05/05/2026", "Fam{T}, Pat", 4)>
     <InlineData("FamilyFeeAdjustmentReport/PrintExceptionReport", "StartDate|01/01/2026|StopDate|06/30/2026", "Fam{T}, Pat", 2)>
     <InlineData("ProviderPaymentRequestReport/DisplayReport", "StartYear|2026|StartMonth|1|StopYear|2026|StopMonth|6", "Provider {T}", 11)>
-    Public Sub J103_J108_J148_J212_TwoProvidersOfOneNamePrintEachGroupOnce(path As String, fields As String, text As String, count As Integer)
+    Public Sub TwoProvidersOfOneNamePrintEachGroupOnce(path As String, fields As String, text As String, count As Integer)
         Sql(IO.File.ReadAllText(IO.Path.Combine(Site.Root, "tests", "CARE.Tests", "ReportsCData.sql")).Replace("__T__", T))
         Dim pdf = Report("/Reports/" & path, {"DivisionID", "0"}.Concat(fields.Split("|"c)).ToArray())
         Assert.Equal(count, Regex.Matches(pdf, "\(" & Regex.Escape(text.Replace("{T}", T)) & "\) Tj").Count)

@@ -96,12 +96,12 @@ Public Class ReportsBTests
     <InlineData("ChildAndAdultCareFoodProgramReport/DisplayDetailReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ClaimingMethod=1", "Kid{T}, Kim \({Kid}\)|Lunch Base|2/3/2026")>
     <InlineData("EnrollmentAttendanceRegisterReport/DisplayReport", "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1&ShowTotalPaymentsByDivision=true&ShowCriteria=true", "Provider {T}|Room {T}|February 2026")>
     <InlineData("CW115Report/DisplayDetailReport", "DivisionID=1&StartDate=2/1/2026&StopDate=2/28/2026&DataSource=1&ReportVersion=3&InitialRevised=1&DetailCheck1=true&DetailCheck9=true", "Families: WelfareWork|Fam{T}, Pat|Expenditures: WelfareWork|Kid{T}, Kim")>
-    Public Sub J121_J150_ReportsPrintTheirRows(path As String, form As String, texts As String)
+    Public Sub ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
 
     <Fact>
-    Public Sub J130_DetailPrintsCurrentDataOfASubmittedMonth()
+    Public Sub FoodProgramDetailPrintsCurrentDataOfASubmittedMonth()
         ' February submitted (moved to the history): its current data has no lines and prints, its history the child's.
         ' Entry submits every day of the month: a Saturday without meals is no day meals were served (claim item 8), the site is item 6.
         Own()
@@ -114,7 +114,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J142_RegisterMarksDaysWithTheLettersOfItsKey()
+    Public Sub AttendanceRegisterMarksDaysWithTheLettersOfItsKey()
         Own()
         Const register = "/Reports/EnrollmentAttendanceRegisterReport/DisplayReport", criteria = "DivisionID=1&Month=2&Year=2026&ProviderID={Prov}&DataSource=1"
         ' February: present 2 and 3, excused (Ill) on the 4th, the other scheduled weekdays unexcused.
@@ -132,7 +132,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J121_J150_CriteriaFormsOpen()
+    Public Sub CriteriaFormsOpen()
         For Each form In {"CD9608BReport", "CD9608Report", "CDD801AReport", "CDD801BReport", "CertificateReport", "CertificateStatusReport", "CheckRegisterReport",
                           "ChildAbsenceReport", "ChildAgingReport", "ChildAndAdultCareFoodProgramReport", "ChildCareServiceAgreementReport",
                           "ChildEmergencyContactReport", "ChildEmergencyContactReport/Criteria/" & Kid, "ComplianceReport", "ConsecutiveAbsenceReport",
@@ -145,7 +145,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J121_J122_CD9608ListsOnlyElevenAndTwelveYearOldChildren()
+    Public Sub CD9608ListsOnlyElevenAndTwelveYearOldChildren()
         Own()
         Const detail = "/Reports/CD9608BReport/DetailReport"
         Const period = "DivisionID=1&StartDate=1/1/2026&StopDate=12/31/2026"
@@ -157,13 +157,13 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J133_CompliancePrintsTheFamilysID()
+    Public Sub CompliancePrintsTheFamilysID()
         Dim file = Report("/Reports/ComplianceReport/DisplayReport", "DivisionID=1&SpecialistID=0&ComplianceType=1&ComplianceTaskID=0&CompletedStatus=2&SortBy=1")
         Assert.Matches("\(Pat Fam" & T & "\) Tj ET\s+BT [^(]*\(Family ID:\) Tj ET\s+BT [^(]*\(" & Fam & "\) Tj", file)
     End Sub
 
     <Fact>
-    Public Sub J133_TheTasksListIsTheComplianceTypes()
+    Public Sub TheTasksListIsTheComplianceTypes()
         Dim page = Site.GetPage("/Reports/ComplianceReport")
         ' As the page comes (type All), the task is 0: all tasks, which the report's rule lets through.
         Assert.Matches("<select id=""ComplianceTaskID"" name=""ComplianceTaskID""[^>]*><option value=""0"">", page)
@@ -173,7 +173,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J121_CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
+    Public Sub CD9608BSummaryPrintsTheHeaderSavedForTheDivision()
         ' The division's header is opened from the report's page and saved with its form.
         Dim header = CallForm(Site, CallForm(Site, Site.GetPage("/Reports/CD9608BReport"), "ModifyHeader", "id", "1"), "SaveHeader",
                               "VendorNumber", "V" & T, "AgencyContact", "Ann", "TelephoneNumber", "555-0199")
@@ -184,13 +184,13 @@ Public Class ReportsBTests
     <Theory>
     <InlineData("CDD801AReport", "VendorNumber")>
     <InlineData("CW115Report", "ContactPerson")>
-    Public Sub J123_J137_TheHeaderIsEditedFromTheReportsPage(report As String, field As String)
+    Public Sub TheHeaderIsEditedFromTheReportsPage(report As String, field As String)
         CallForm(Site, CallForm(Site, Site.GetPage("/Reports/" & report), "ModifyHeader", "id", "1"), "SaveHeader", field, "H" & T)
         Assert.Contains("value=""H" & T & """", CallForm(Site, Site.GetPage("/Reports/" & report), "ModifyHeader", "id", "1"))
     End Sub
 
     <Fact>
-    Public Sub J125_FamilyCertificatesInBothLayoutsAndTheSignature()
+    Public Sub FamilyCertificatesInBothLayoutsAndTheSignature()
         Own()
         For Each layout In {"1", "2"}
             AssertPdf(Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=" & layout),
@@ -205,7 +205,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_SavedCertificatePrintsAsEachTypeOfTheForm()
+    Public Sub SavedCertificatePrintsAsEachTypeOfTheForm()
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
         Assert.Contains("name=""CertificateType""", Site.GetPage("/Reports/CertificateReport"))
         For Each type In {"2:Kim Kid{T}|Payee {T}|31.5000", "3:Pat Fam{T}|Payee {T}|31.5000", "0:Kim Kid{T}|Provider {T}|Friday|$25.00",
@@ -217,7 +217,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_AgencyLayoutsThatTheOptionsChoose()
+    Public Sub CertificateAgencyLayoutsThatTheOptionsChoose()
         Own() ' the bulk certificates (ZenvoTra) are saved
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
         Dim saved = "CertificateID=" & certificate & "&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1&CertificateType="
@@ -254,7 +254,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_CertificatesTickTheDaysOfTheSchedule()
+    Public Sub CertificatesTickTheDaysOfTheSchedule()
         Own()
         ScheduleMondayWednesdayFriday()
         Assert.Matches(MondayWednesdayFriday, Report("/Reports/CertificateReport/PrintFamilyCertificate",
@@ -267,7 +267,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_ELRATIACertificatePrintsTheDaysOfTheSchedule()
+    Public Sub ELRATIACertificatePrintsTheDaysOfTheSchedule()
         Own()
         ScheduleMondayWednesdayFriday()
         ChildProviderData.WithOption("CertificateFormat", "5",
@@ -279,7 +279,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_CertificatePrintsTheFamilysFeeInForce()
+    Public Sub CertificatePrintsTheFamilysFeeInForce()
         Own()
         ' The family's own fee schedule for its size (13) and income: 17.25 / 9.75 with its income of January, 21.50 / 11.00 with that of June.
         Sql(Fill("WITH d AS (INSERT INTO ""tblFamilyFeeDescription"" (""FamilyFeeDescription"") VALUES ('Fees {T}') RETURNING ""FamilyFeeDescriptionID""), " &
@@ -298,7 +298,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_CertificatesOneAChildShowTheFeesOfEachFamilysFeeType()
+    Public Sub CertificatesOneAChildShowTheFeesOfEachFamilysFeeType()
         ' Two families at one provider, each with a fee schedule of its own: fee type 1 prints the full-time fee alone, 0 both.
         OwnFees(1, "17.25", "9.75")
         Dim firstKid = Kid
@@ -315,7 +315,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J125_SavedCertificateShowsTheFeesOfTheFamilysFeeType()
+    Public Sub SavedCertificateShowsTheFeesOfTheFamilysFeeType()
         ' A family of fee type 1 with a fee schedule of its own: its saved certificate prints the full-time fee alone.
         OwnFees(1, "17.25", "9.75")
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
@@ -334,7 +334,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J209_SpanishCertificatePrintsThroughTheProviderNOAReport()
+    Public Sub SpanishCertificatePrintsThroughTheProviderNOAReport()
         ' A saved certificate with Spanish ticked prints its Spanish layout (CertificateFormat 1) on the provider NOA page.
         Own()
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
@@ -353,7 +353,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J143_EveningSchedulesTickTheDaysOfTheSchedule()
+    Public Sub EveningSchedulesTickTheDaysOfTheSchedule()
         Own()
         ScheduleMondayWednesdayFriday()
         Dim file = Report("/Reports/EveningWeekendSchedulesReport/DisplayReport", "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1")
@@ -361,7 +361,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J148_J149_FeeScreensPrintTheirReports()
+    Public Sub FeeScreensPrintTheirReports()
         Dim criteria = "DivisionID=1&FamilyID={Fam}&ChildID=&ProgramID=&SpecialistID=&ProviderID=&StartDate=01/01/2026&StopDate=03/31/2026"
         For Each button In {"FamilyFeeAdjustment:Print summary:&ProgramGroupID=&Variable=0&TransactionDate=03/31/2026:Kid{T}, Kim|Full {T}|Part {T}|95.2500|-54.7500",
                             "FamilyFeeAdjustment:Print exceptions:&ProgramGroupID=&Variable=0&TransactionDate=03/31/2026:Fam{T}, Pat|Kid{T}, Kim",
@@ -373,7 +373,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J123_J127_J139_ExportsHoldTheRows()
+    Public Sub ExportsHoldTheRows()
         Assert.Contains(vbTab & "KID" & T.ToUpper() & vbTab & "KIM" & vbTab & "03012022" & vbTab, Report("/Reports/CDD801AReport/Export",
                         "DivisionID=1&ProgramGroupID=0&Month=2&Year=2026&DataSource=1&ExcludePrivateFamilies=false&FileName=801AExport.txt"))
         Assert.Contains(",PAYEE " & T.ToUpper() & ",1234.5600,", Report("/Reports/CheckRegisterReport/Export", "DivisionID=1&ProviderID={Prov}&CheckType=2&Void=2&Reconciled=2&DataSource=1"))
@@ -382,13 +382,13 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J123_TheExportsFileNameIsTheDivisionsVendorNumberAndTheMonth()
+    Public Sub TheCDD801AExportsFileNameIsTheDivisionsVendorNumberAndTheMonth()
         Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/CDD801AReport"), "data-fill=""([^""]+)""[^>]*data-key=""fileName""").Groups(1).Value
         Assert.Contains("_022026.txt""", Site.GetPage(fill & "?DivisionID=1&Month=2&Year=2026"))
     End Sub
 
     <Fact>
-    Public Sub J128_J134_AbsencesAndTheirDateChecks()
+    Public Sub AbsencesAndTheirDateChecks()
         ' The child attends 2 and 3 February and nothing after, so 4–13 February are eight scheduled days absent in a row.
         Dim criteria = "DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount="
         AssertPdf(Report("/Reports/ConsecutiveAbsenceReport/DisplayReport", criteria & "8"), "Kid{T}, Kim|2/4/2026|2/13/2026|Ill")
@@ -398,7 +398,7 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
-    Public Sub J128_J134_TheExportButtonsExportTheAbsences()
+    Public Sub TheExportButtonsExportTheAbsences()
         For Each r In {"ChildAbsenceReport|DivisionID=1&AbsenceTypeID=0&SortBy=1&StartDate=2/1/2026&StopDate=2/28/2026&TerminationStatus=2",
                        "ConsecutiveAbsenceReport|DivisionID=1&ProviderID={Prov}&StartDate=2/2/2026&StopDate=2/13/2026&DataSource=1&ConsecutiveEnrolledDaysAbsentCount=8"}
             Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/" & r.Split("|"c)(0)), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value

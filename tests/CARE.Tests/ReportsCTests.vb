@@ -55,7 +55,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J165_J180_DivisionListings()
+    Public Sub DivisionListingsPrintTheDivisionsRows()
         AssertPdf(Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "1"), "Fam" & T & ", Pat", "Program " & T)
         ' The division criterion is passed on: no family of ours in division 2.
         Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyTANFReport/DisplayReport", "DivisionID", "2"))
@@ -63,7 +63,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J178_GroupRightsAndUsers()
+    Public Sub GroupRightsPrintTheGroupAndItsUsers()
         AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ActiveInactive", "0"), "Group " & T, "Yes", "No")
         AssertPdf(Report("/Reports/GroupRightsReport/DisplayReport", "SecurityGroup", Grp.ToString(), "ShowUsers", "true", "ActiveInactive", "2"),
                   "User" & T & ", Una", "u" & T, "Inactive")
@@ -71,7 +71,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J174_FixedPaymentSummary()
+    Public Sub FixedPaymentSummaryPrintsThePaymentsInForce()
         AssertPdf(Report("/Reports/FixedPaymentSummaryReport/DisplayReport", "Year", "2026", "Month", "3", "ProgramGroupID", "0", "ProgramID", "0"),
                   "Kid" & T & ", Kim", "AP" & T, "Monthly", "321.4500")
         ' Ended in June: not in force in July.
@@ -79,7 +79,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J172_J173_FiscalExportAndTransfer()
+    Public Sub FiscalExportAndTransferPrintTheVoucherByMonth()
         Dim v = Voucher.ToString()
         AssertPdf(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v,
                          "VoucherIDTo", v, "StartDate", "03/01/2026", "StopDate", "03/31/2026"),
@@ -102,7 +102,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J173_TwoExportMonthsPrintEachMonthOnce()
+    Public Sub TwoExportMonthsPrintEachMonthOnce()
         ' Our voucher's line again as the next voucher, exported in April, and as the one after, exported in March: March prints once, both its vouchers under it.
         Dim v = CInt(Voucher)
         Sql("INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(l, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + i, " &
@@ -115,17 +115,17 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J177_FoodProgramSnackSheet()
+    Public Sub FoodProgramSnackSheetPrintsTheChild()
         AssertPdf(Report("/Reports/FoodProgramSnackReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                          "StartDate", "03/02/2026", "StopDate", "03/06/2026", "SortBy", "0"), "Spring 2026", "Room " & T, "Kid" & T & ", Kim", "Pat Fam" & T)
     End Sub
     <Fact>
-    Public Sub J161_NOATemplateListing()
+    Public Sub NOATemplateListingPrintsTheTemplate()
         AssertPdf(Report("/Reports/FamilyNOATemplateReport/DisplayReport"), "Type " & T, "Text " & T, "Yes")
     End Sub
 
     <Fact>
-    Public Sub J152_J154_FeeReceiptAndRegister()
+    Public Sub FeeReceiptsAndRegisterPrintTheFamilysLines()
         ' A payment plan of two installments (sfrmFamily_subPaymentPlan_InvoiceBalance, as the plan screens post it).
         Sql("SELECT ""sfrmFamily_subPaymentPlan_InvoiceBalance""(" & Fam & ", " & Fam & ", '2026-05-01', '2026-05-01', '', 2, 60, 1)")
         Dim receipts = Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026",
@@ -141,7 +141,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J152_EnteredAndPostedReceiptsOfTheSameNumberPrintApart()
+    Public Sub EnteredAndPostedReceiptsOfTheSameNumberPrintApart()
         ' The family's receipts posted (in a division of its own, which the administrator is given), then 10.10 entered on 20 April under the ledger ID of the posted 61.
         Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
         Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam & "; INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (1, " & div & ")")
@@ -158,7 +158,7 @@ Public Class ReportsCTests
     <Theory>
     <InlineData("FamilyFeesByClassroomReport")>
     <InlineData("FamilyFeeSummaryByClassroomReport")>
-    Public Sub J155_J157_FeesByClassroomWithDuplicates(controller As String)
+    Public Sub FeesByClassroomMarkAndTakeOutDuplicates(controller As String)
         ' February billed on two invoices: both marked, the repeat taken back out (375.50 less 150).
         AssertPdf(Report("/Reports/" & controller & "/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "DataSource", "1",
                          "StartDate", "01/01/2026", "StopDate", "12/31/2026"),
@@ -166,7 +166,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J158_FeeTaxCertificate()
+    Public Sub FeeTaxCertificatePrintsTheYearsReceipts()
         ' The receipts applied in the year: 61 and 62.
         AssertPdf(Report("/Reports/FamilyFeeTaxCertificateReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "StartDate", "01/01/2026",
                          "StopDate", "12/31/2026", "FamilyTermShow", "2"), "Pat Fam" & T, "2 Oak St", "123.0000")
@@ -175,7 +175,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J158_TaxCertificateCountsThePaymentsPosted()
+    Public Sub TaxCertificateCountsThePaymentsPosted()
         ' The family in a division of its own (which the administrator is given), its receipts (61 on 10 March, 62 on 10 April) posted from cash receipt entry.
         Dim div = Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('D', 'Div " & T & "', false, false) RETURNING ""DivisionID""")
         Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & div & " WHERE ""FamilyID"" = " & Fam & "; INSERT INTO ""tlnkUserDivision"" (""UserID"", ""DivisionID"") VALUES (1, " & div & ")")
@@ -188,7 +188,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_HourlyChildCount()
+    Public Sub HourlyChildCountCountsTheScheduledHalfHours()
         ' Scheduled 8:00 to 16:00: counted in the half hours from 8:00 through 15:30 of each weekday.
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                           "StartDate", "03/02/2026", "StopDate", "03/03/2026", "ReportFormat", "0", "SortBy", "0")
@@ -203,7 +203,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_HourlySubtotalsCountTheChildrenOfEachHalfHour()
+    Public Sub HourlySubtotalsCountTheChildrenOfEachHalfHour()
         ' Scheduled 8:00 to 16:00: the subtotals from 7:30 to 22:00 count the child from 8:00 through 15:30 only.
         Dim file = Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                           "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0")
@@ -212,7 +212,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_HourlyChildCountTakesTheDaysOfTheSchedule()
+    Public Sub HourlyChildCountTakesTheDaysOfTheSchedule()
         ' Scheduled Monday, Wednesday and Friday: counted on Monday 2 March, not on Tuesday 3 March.
         Sql("DELETE FROM ""tlnkScheduleDetailDay"" dd USING ""tblScheduleDetail"" d, ""tblSchedule"" s WHERE dd.""ScheduleDetailID"" = d.""ScheduleDetailID"" " &
             "AND d.""ScheduleID"" = s.""ScheduleID"" AND s.""ChildID"" = " & Kid & " AND dd.""DayID"" IN (3, 5)")
@@ -223,13 +223,13 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_HourlyChildCountOfAClassroomWithoutAMaximumEnrollment()
+    Public Sub HourlyChildCountOfAClassroomWithoutAMaximumEnrollment()
         Sql("UPDATE ""tblClassroom"" SET ""MaximumEnrollment"" = NULL WHERE ""ProviderID"" = " & Prov)
         AssertPdf(Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1",
                          "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"), "Room " & T, "Kid" & T & ", Kim")
     End Sub
     <Fact>
-    Public Sub J179_SelvaVexClassroomFooterCoversItsWriteInNames()
+    Public Sub SelvaVexClassroomFooterCoversItsWriteInNames()
         ' The SelvaVex layout's classroom footer covers each write-in row's name with a white box: our child's name prints once, in its row.
         Dim file = WithOption("HourlyChildCountFormat", "2", Function() Report("/Reports/HourlyChildCountReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(),
                               "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/02/2026", "ReportFormat", "0", "SortBy", "0"))
@@ -237,7 +237,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_TwoProvidersOnOneDayPrintUnderThatDay()
+    Public Sub TwoProvidersOnOneDayPrintUnderThatDay()
         ' Provider {T}b's classroom has our child on the same days: the standard layout prints Monday's classrooms of both providers, then Tuesday's.
         Sql("DO $$ DECLARE s int := (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ProviderID"" = " & Prov & "); p2 int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); " &
             "c2 int := (SELECT max(""ClassroomID"") + 1 FROM ""tblClassroom""); s2 int := (SELECT max(""ScheduleID"") + 1 FROM ""tblSchedule""); " &
@@ -254,7 +254,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J179_TwoWeeksPrintEachDateAlone()
+    Public Sub TwoWeeksPrintEachDateAlone()
         ' Each day prints its date: the standard layout's two Mondays, and the SelvaVex summary (option 2, ReportFormat 1)
         ' a page for each date in turn, each with our one child against the capacity of 12.
         Dim fields = {"DivisionID", "1", "ProviderID", Prov.ToString(), "AgencyOwnedCenter", "1", "StartDate", "03/02/2026", "StopDate", "03/13/2026", "SortBy", "0", "ReportFormat"}
@@ -270,13 +270,13 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J162_PaymentPlanQueue()
+    Public Sub PaymentPlanQueuePrintsTheRequest()
         Dim plan = Sql("SELECT ""PaymentPlanQueueID"" FROM ""tblFamilyPaymentPlanQueue"" WHERE ""Description"" = 'Plan " & T & "'")
         AssertPdf(Report("/Reports/FamilyPaymentPlanReport/DisplayReport", "ID", plan.ToString()), "PAYMENT PLAN REQUEST", "Pat Fam" & T, "225.5000",
                   "02/01/2026 - 02/28/2026", "150.0000")
     End Sub
     <Fact>
-    Public Sub J151_FeeListingAndExport()
+    Public Sub FeeListingPrintsAndExportsTheFamily()
         Dim criteria = {"DivisionID", "1", "StartDate", "01/01/2026", "StopDate", "01/31/2026", "FamilyFeeBillingStatus", "0", "FamilyStatusID", "0"}
         ' A household of 13 with 4321 of income falls on the schedule's row from 4000: 12.34 full time.
         AssertPdf(Report("/Reports/FamilyFeeListingReport/DisplayReport", criteria.Concat({"ShowScheduleData", "true"}).ToArray()),
@@ -296,7 +296,7 @@ Public Class ReportsCTests
         End Using
     End Sub
     <Fact>
-    Public Sub J163_RecertificationDue()
+    Public Sub RecertificationDueListsTheFamiliesNotTerminated()
         Dim criteria = {"DivisionID", "1", "StartDate", "12/01/2026", "StopDate", "12/31/2026", "SortBy", "1", "ChildTerminationStatus", "0",
                         "AgencyOwnedCenter", "2", "Language", "2", "ShowChildren", "true", "ShowSchedules", "true", "ShowPrimarySpecialist", "1"}
         ' Certified to December 31st; form status 0 asks for the families not terminated.
@@ -306,14 +306,14 @@ Public Class ReportsCTests
     End Sub
     ''' <summary>The Language choice goes by the family's document language, as its notice prints: a Spanish family is listed, marked Spanish, for Spanish only.</summary>
     <Fact>
-    Public Sub J163_RecertificationLanguageIsTheDocumentLanguage()
+    Public Sub RecertificationLanguageIsTheDocumentLanguage()
         Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = (SELECT ""NativeLanguageID"" FROM ""tlkpNativeLanguage"" WHERE ""NativeLanguage"" = 'Spanish' LIMIT 1) WHERE ""FamilyID"" = " & Fam)
         Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "StartDate", "12/01/2026", "StopDate", "12/31/2026", "SortBy", "1", "FamilyTerminationStatus", "0", "ChildTerminationStatus", "0"}
         AssertPdf(Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"Language", "1"}).ToArray()), Fam & " - Fam" & T & ", Pat", "[X] Spanish")
         Assert.DoesNotContain("Fam" & T, Report("/Reports/FamilyRecertificationReport/DisplayReport", criteria.Concat({"Language", "0"}).ToArray()))
     End Sub
     <Fact>
-    Public Sub J159_FamilyIntake()
+    Public Sub FamilyIntakePrintsTheChildsAgeOnTheIntakeDate()
         Dim type = Sql("SELECT ""IntakeTransactionTypeID"" FROM ""tlkpIntakeTransactionType"" WHERE ""IntakeTransactionType"" = 'Intake " & T & "'")
         Assert.Contains("Intake " & T, Site.GetPage("/Reports/FamilyIntakeReport/Criteria/" & Fam))
         ' Born March 1st 2022: four on the intake date, three the day before.
@@ -323,7 +323,7 @@ Public Class ReportsCTests
         Assert.Equal(3, Sql("SELECT ""ChildAge"" FROM ""srptFamilyIntake""(" & Prov & ", " & Fam & ", 0, false, false, '2026-02-28')"))
     End Sub
     <Fact>
-    Public Sub J176_FoodProgramEligibilityAndHeader()
+    Public Sub FoodProgramEligibilityPrintsTheBandsAndItsHeader()
         Dim criteria = {"DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3", "AgencyOwnedCenter", "1", "SortBy", "1",
                         "AgencyName_Report", "Sponsor " & T}
         ' The family is on cash aid: categorically free. The one provider's rows print from page 1 (its header breaks the page only after another's).
@@ -342,13 +342,13 @@ Public Class ReportsCTests
     End Sub
     ''' <summary>A family that no eligibility band matches (off cash aid, its food program eligibility waived) prints on the standard layout.</summary>
     <Fact>
-    Public Sub J176_AFamilyNoBandMatchesIsPrintedOnTheStandardLayout()
+    Public Sub AFamilyNoBandMatchesIsPrintedOnTheStandardLayout()
         Sql("UPDATE ""tblFamily"" SET ""OnAid"" = false WHERE ""FamilyID"" = " & Fam & "; UPDATE ""tblFamilyIncomeFeeHistory"" SET ""WaiveFoodProgramEligibility"" = true WHERE ""FamilyID"" = " & Fam)
         AssertPdf(Report("/Reports/FoodProgramEligibilityReport/DisplayReport", "DivisionID", "1", "ProviderID", Prov.ToString(), "Year", "2026", "Month", "3",
                          "AgencyOwnedCenter", "1", "SortBy", "1", "ReportFormat", "1"), "Kim Kid" & T, "3/1/2026 - 3/31/2026")
     End Sub
     <Fact>
-    Public Sub J153_FeeProjectionProcessAndReport()
+    Public Sub FeeProjectionProcessAndReport()
         Dim criteria = {"StartDate", "07/01/2025", "StopDate", "06/30/2026", "DivisionID", "1", "FamilyID", Fam.ToString()}
         ' The page calls the process in place (its answer is JSON).
         Assert.Contains("<form data-call method=""post"" action=""/Reports/FamilyFeeProjectionReport/ProcessProjection""", Site.GetPage("/Reports/FamilyFeeProjectionReport"))
@@ -360,7 +360,7 @@ Public Class ReportsCTests
         Assert.Contains("""success"":0", Site.GetPage("/Reports/FamilyFeeProjectionReport/ProjectionProcessCancel"))
     End Sub
     <Fact>
-    Public Sub J171_FENVARIO9516DWithHeader()
+    Public Sub FENVARIO9516DPrintsItsDaysWithTheHeader()
         Dim division = Sql("SELECT min(""DivisionID"") FROM ""tlkpDivision""").ToString()
         ' The division's header is opened from the report's page and saved with its form.
         CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FENVARIO9516DReport"), "ModifyHeader", "id", division), "SaveHeader", "AgencyName", "Agency " & T,
@@ -379,7 +379,7 @@ Public Class ReportsCTests
     <InlineData("1", "Fam{0}, Pat")>
     <InlineData("2", "Pat Fam{0}")>
     <InlineData("3", "Provider {0}")>
-    Public Sub J164_FamilyReportAndMailingLabels(format As String, name As String)
+    Public Sub FamilyReportAndMailingLabels(format As String, name As String)
         Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", format, "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
                           "FamilyTermShow", "2", "ChildTermShow", "2", "ZipCodeTo", "", "ShowChildren", "true", "ShowSchedules", "true")
         Assert.Contains("%PDF", file)
@@ -387,7 +387,7 @@ Public Class ReportsCTests
         Assert.Contains(If(format = "3", "1 Main St", "2 Oak St"), file)
     End Sub
     <Fact>
-    Public Sub J164_AFamilyWithTwoChildrenPrintsOnceWithBoth()
+    Public Sub AFamilyWithTwoChildrenPrintsOnceWithBoth()
         Sql("INSERT INTO ""tblChild"" (""FamilyID"", ""ChildID"", ""FirstName"", ""LastName"", ""BirthDate"", ""FirstEnrolled"", ""ConcurrentCare"", ""LOA"", ""FosterChild"", " &
             """GuardianChild"", ""Exclude9600"", ""CD9608OnFile"", ""EntryDate"", ""ExcludeFromFoodProgram"") SELECT " & Fam & ", max(""ChildID"") + 1, 'Lee', 'Kid" & T & "', " &
             "'2023-03-01', '2026-01-01', false, false, false, false, false, false, now(), false FROM ""tblChild""")
@@ -399,12 +399,12 @@ Public Class ReportsCTests
         Assert.Contains(" - Kid" & T & ", Lee", file)
     End Sub
     <Fact>
-    Public Sub J164_TheExportFormExportsTheFamily()
+    Public Sub TheFamilyReportsExportFormExportsTheFamily()
         Assert.Contains("Fam" & T, CallForm(Site, Site.GetPage("/Reports/FamilyReport"), "FamilyReport/ExportReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "FamilyTermShow", "2", "ChildTermShow", "2"))
     End Sub
 
     <Fact>
-    Public Sub J164_FamilyWithoutIncomeHistoryUnderTheFormsEmptySizeAndIncome()
+    Public Sub FamilyWithoutIncomeHistoryUnderTheFormsEmptySizeAndIncome()
         Sql("DELETE FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" IN (SELECT ""IncomeFeeID"" FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam & "); " &
             "DELETE FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam)
         Dim file = Report("/Reports/FamilyReport/DisplayReport", "ReportFormat", "2", "UseMainAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
@@ -413,7 +413,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J164_TheSchoolsTracksFillTheTrackList()
+    Public Sub TheSchoolsTracksFillTheTrackList()
         Sql("INSERT INTO ""tlkpSchoolDistrict"" (""SchoolDistrictID"", ""SchoolDistrict"") SELECT coalesce(max(""SchoolDistrictID""), 0) + 1, 'D" & T & "' FROM ""tlkpSchoolDistrict""")
         Dim school = Sql("INSERT INTO ""tblSchool"" (""SchoolID"", ""SchoolName"", ""SchoolDistrictID"", ""Inactive"") SELECT coalesce(max(""SchoolID""), 0) + 1, 'S" & T & "', " &
                          "(SELECT ""SchoolDistrictID"" FROM ""tlkpSchoolDistrict"" WHERE ""SchoolDistrict"" = 'D" & T & "'), false FROM ""tblSchool"" RETURNING ""SchoolID""")
@@ -423,7 +423,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J175_FoodProgramApplicationHeaderAndHousehold()
+    Public Sub FoodProgramApplicationHeaderAndHousehold()
         Dim division = Sql("SELECT ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyID"" = " & Fam).ToString()
         ' The division's header is opened from the report's page and saved with its form.
         CallForm(Site, CallForm(Site, Site.GetPage("/Reports/FoodProgramApplicationReport"), "ModifyHeader", "id", division), "SaveHeader", "CenterName", "Center " & T,
@@ -441,13 +441,13 @@ Public Class ReportsCTests
         Assert.Equal("Other " & T, Sql("SELECT ""CenterName"" FROM ""tblFoodProgramApplicationReport_Header"" WHERE ""DivisionID"" = " & other))
     End Sub
     <Fact>
-    Public Sub J156_FeeStatementStandardLayout()
+    Public Sub FeeStatementStandardLayoutPrintsTheAmountDue()
         ' March: February's 150 brought forward, then 150 (billed again) and 75.50: 375.50 due.
         AssertPdf(Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1", "FamilyID", Fam.ToString(), "Year", "2026", "Month", "3",
                        "FamilyTerminationStatus", "1"), "Pat Fam" & T, "From 3/1/2026 To 3/31/2026", "Fee March " & T, "150.0000", "225.5000", "375.5000")
     End Sub
     <Fact>
-    Public Sub J160_FamilyNoticesOfAction()
+    Public Sub FamilyNoticesOfActionPrintTheScheduleFeeAndProjection()
         Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
         Assert.Contains("name=""ID"" data-required=""data-required""", Site.GetPage("/Reports/FamilyNOAReport"))
         ' The approval in the staff layout (ZENROVEX 4): the schedule it names (8 hours Monday to Friday) and the fee in force (12.34).
@@ -484,7 +484,7 @@ Public Class ReportsCTests
     End Function
 
     <Fact>
-    Public Sub J166_FENVARIO8501DortanorWithHeaderAndAccounting()
+    Public Sub FENVARIO8501DortanorWithHeaderAndAccounting()
         SaveHeaderAndAccounting("FENVARIO8501DORTANORReport", "SectionIIIHeadStartPrior", "100", "SectionIIIHeadStartCurrent", "25.5",
                                 "SectionIVCertificatedSalariesCurrent", "1000", "SectionIVClassifiedSalariesCurrent", "500", "SectionIVIndirectCostsPercentage", "12.5")
         ' Scheduled: 42 weekdays in January and February (the fiscal year before March), 22 in March; Head Start 100 + 25.50.
@@ -504,7 +504,7 @@ Public Class ReportsCTests
     ''' <summary>April submitted on the attendance screen, an absence on the 8th: the fiscal report and its detail listing
     ''' count its attended days, for the month and to the 10th.</summary>
     <Fact>
-    Public Sub J166_J167_SubmittedAttendanceCounts()
+    Public Sub FENVARIO8501CountsSubmittedAttendance()
         Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill (reports-c)'")
         AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0)
         ' Attended: 3 days before April in the fiscal year (working), 21 of April's 22 weekdays (submitted, 8 hours each), 7 to the 10th.
@@ -517,7 +517,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J167_FENVARIO8501()
+    Public Sub FENVARIO8501PrintsItsHeaderAndScheduledDays()
         SaveHeaderAndAccounting("FENVARIO8501Report", "SectionIIITransferFromReserveGeneralCurrent", "40", "SectionIIITransferFromReserveProfessionalDevelopmentCurrent", "2")
         AssertPdf(Fenvario("FENVARIO8501Report", "DisplayReport", "0"), "Agency " & T, "42", "22", "40.0000", "42.0000")
         ' Scheduled in March: 21 full-time days and the three-quarter one attended.
@@ -525,7 +525,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J168_FENVARIO9500AP()
+    Public Sub FENVARIO9500APPrintsTheStage2Payments()
         ' Our family alone in a division of its own, in Stage 2 from Stage 1, its Stage 2 ending in May.
         Dim division = Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""")
         Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & ", ""Stage1Date"" = '2024-01-01', ""Stage2Date"" = '2025-01-01', ""Stage2Stop"" = '2026-05-31' WHERE ""FamilyID"" = " & Fam)
@@ -541,7 +541,7 @@ Public Class ReportsCTests
     <Theory>
     <InlineData("FENVARIO9500AttendanceReport")>
     <InlineData("FENVARIO9500DORTANORReport")>
-    Public Sub J169_J170_FENVARIO9500(controller As String)
+    Public Sub FENVARIO9500PrintsItsHeaderAndDays(controller As String)
         SaveHeaderAndAccounting(controller, "SectionIIIHeadStartCurrent", "7.25")
         AssertPdf(Fenvario(controller, "DisplayReport", "0"), "Agency " & T, "42", "22", "7.2500")
         AssertPdf(Fenvario(controller, "DisplayDetailReport", "1"), "Kid" & T & ", Kim", "8.0000")
@@ -560,7 +560,7 @@ Public Class ReportsCTests
     End Function
 
     <Fact>
-    Public Sub J156_FeeStatementAgencyLayouts()
+    Public Sub FeeStatementAgencyLayouts()
         ' Every layout the option FamilyFeeStatement names (1 to 23) prints our family's March statement.
         For layout = 1 To 23
             Dim file = WithOption("FamilyFeeStatement", layout.ToString(), Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID", "1",
@@ -571,7 +571,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J156_EachFormatsFooterShowsTheFamilysFigures()
+    Public Sub EachFeeStatementFormatsFooterShowsTheFamilysFigures()
         ' A payment of 50 on March 15th, the family's last line: each footer shows February's 150, the 50 and March's 225.50
         ' (net of the payment 175.50, where the layout adds it to the prior charges) and the family's balance, 325.50.
         Sql("INSERT INTO ""tblARLedger"" (""LedgerID"", ""LedgerDate"", ""BatchID"", ""InvoiceID"", ""InvoiceDate"", ""FamilyID"", ""Total"", ""TransactionTypeID"", ""UserID"", ""Void"") " &
@@ -608,7 +608,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J152_J179_ReceiptAndHourlyCountAgencyLayouts()
+    Public Sub ReceiptAndHourlyCountAgencyLayouts()
         AssertPdf(WithOption("FamilyFeeReceiptFormat", "2", Function() Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1",
                   "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026")), "Pat Fam" & T, "99-" & T, "RECEIPT")
         For Each layout In {"1", "2", "3"}
@@ -621,7 +621,7 @@ Public Class ReportsCTests
                      ", 0, 1, '2026-03-02', '2026-03-02', 0)"))
     End Sub
     <Fact>
-    Public Sub J160_NoticeLayoutsByTypeAndOption()
+    Public Sub NoticeLayoutsByTypeAndOption()
         Dim noa = CInt(Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1"))
         ' The DALLAFEN default determination (ST110) prints the form's own fields, kept in its table.
         Sql("INSERT INTO ""tlnkFamilyNOA_DALLAFEN_Default_ST110"" (""FamilyNOAID"", ""EnclosedCalWORKsAgreement"", ""RequestReffered"", ""RequestHandlerName"", " &
@@ -659,7 +659,7 @@ Public Class ReportsCTests
     <InlineData("5", "Denied")>
     <InlineData("5", "Change")>
     <InlineData("11", "InitialApproval")>
-    Public Sub J160_BulkNoticesInTheDALLAFENLayouts(format As String, action As String)
+    Public Sub BulkNoticesInTheDALLAFENLayouts(format As String, action As String)
         Dim file = WithOption("FamilyNOAFormatDALLAFEN", format, Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
             "FamilyNOATypeID", "2", "EffectiveDate", "03/31/2026", "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(),
             "ShowTerminated", "0", "NOADate", "03/31/2026", "GivenDate", "03/31/2026", "NOAText", "Notice " & T, action, "true", "Mailed", "true"))
@@ -668,7 +668,7 @@ Public Class ReportsCTests
 
     ''' <summary>Bulk family letters (type 6) print the family's ID in the page footer, for the external distributors.</summary>
     <Fact>
-    Public Sub J160_BulkFamilyLettersShowTheFamilyID()
+    Public Sub BulkFamilyLettersShowTheFamilyID()
         Dim file = Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging", "FamilyNOATypeID", "6", "EffectiveDate", "03/31/2026",
             "AppealDate", "04/20/2026", "PrintAddress", "1", "DivisionID", "1", "FamilyID", Fam.ToString(), "ShowTerminated", "0", "NOADate", "03/31/2026",
             "GivenDate", "03/31/2026", "NOAText", "Letter " & T, "Mailed", "true")
@@ -679,7 +679,7 @@ Public Class ReportsCTests
     <Theory>
     <InlineData("Referral", "\(Dear\) Tj ET\s+BT [^(]*\(Pat Fam{T}\) Tj")>
     <InlineData("Ineligibility", "\(Dear Pat Fam{T}, \) Tj")>
-    Public Sub J160_DALLAFENLettersGreetTheParent(action As String, greeting As String)
+    Public Sub DALLAFENLettersGreetTheParent(action As String, greeting As String)
         Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1").ToString()
         Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 2, ""InitialApproval"" = false, """ & action & """ = true WHERE ""FamilyNOAID"" = " & noa)
         Assert.Matches(greeting.Replace("{T}", T), WithOption("FamilyNOAFormatDALLAFEN", "5", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)))
@@ -687,7 +687,7 @@ Public Class ReportsCTests
 
     ''' <summary>A bulk notice of a family whose document language is Spanish prints in Spanish and keeps the language, as the Add screen does.</summary>
     <Fact>
-    Public Sub J160_BulkNoticeInTheFamilysDocumentLanguage()
+    Public Sub BulkNoticeInTheFamilysDocumentLanguage()
         Dim spanish = Sql("INSERT INTO ""tlkpNativeLanguage"" (""NativeLanguage"") VALUES ('Spanish') RETURNING ""NativeLanguageID""").ToString()
         Sql("UPDATE ""tblFamily"" SET ""DocumentLanguageID"" = " & spanish & " WHERE ""FamilyID"" = " & Fam)
         AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "7", Function() Post("/Reports/FamilyNOAReport/DisplayNOABulk", "CalledFrom", "ARAging",
@@ -699,7 +699,7 @@ Public Class ReportsCTests
 
     ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
     <Fact>
-    Public Sub J160_ANewFamilysNoticeWithoutAFeePrints()
+    Public Sub ANewFamilysNoticeWithoutAFeePrints()
         Dim family = System.Text.RegularExpressions.Regex.Match(Site.Post("/CaseManagement/Family/Create", "PrimaryFirstName", "Ann", "PrimaryLastName", "New" & T), "<h2>Family (\d+):").Groups(1).Value
         Site.Post("/CaseManagement/FamilyNOA/Create", "FamilyID", family, "NOADate", "03/01/2026", "EffectiveDate", "03/15/2026", "AppealDate", "03/20/2026",
                   "NOAText", "Fresh " & T, "FamilyNOATypeID", "5")
@@ -710,7 +710,7 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
-    Public Sub J160_BulkNoticesAndSignature()
+    Public Sub BulkNoticesAndSignature()
         ' Delinquent fee notices for the families owing at the end of March (ours alone, by its ID): made and printed together.
         Dim bulk = Site.GetPage("/Reports/FamilyNOAReport/Bulk?calledFrom=ARAging")
         Assert.Contains("name=""CalledFrom"" value=""ARAging""", bulk)

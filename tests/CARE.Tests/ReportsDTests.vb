@@ -69,12 +69,12 @@ Public Class ReportsDTests
     <InlineData("/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026", "Pat Fam{T}|Kim Kid{T}|8.0000|[X]  Working|2400.0000|Acme {T}|9:00:00 AM|5:00:00 PM|Provider {T}|50.0000")>
     <InlineData("/Reports/MELRATIA9600Report/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "CASE{T}|Pat Fam{T}|$2,400.00|Acme {T}|8.0000|Provider {T}")>
     <InlineData("/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker", "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1", "Pat Fam{T}|Acme {T}|8.0000|Provider {T}")>
-    Public Sub J181_J184_J185_J186_J187_J188_J190_J191_J193_J195_J199_J204_J205_J207_J208_J211_ReportListings(path As String, criteria As String, texts As String)
+    Public Sub ReportsPrintTheirRows(path As String, criteria As String, texts As String)
         AssertPdf(Report(path, criteria), texts)
     End Sub
 
     <Fact>
-    Public Sub J207_The9600PrintsTheEmployersNotesWhenShowEmploymentNotesIsOn()
+    Public Sub The9600PrintsTheEmployersNotesWhenShowEmploymentNotesIsOn()
         Sql("UPDATE ""tblFamilyEmployment"" SET ""Notes"" = 'Night shift " & T & "' WHERE ""FamilyID"" = " & Fam)
         Const criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
         ChildProviderData.WithOption("ShowEmploymentNotes", "0", Sub() Assert.DoesNotContain("(Night shift " & T & ")", Report("/Reports/MELRATIA9600Report/DisplayReport", criteria)))
@@ -82,14 +82,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J195_CheckDateRangeIsTheCriteriasCheckDates()
+    Public Sub CheckDateRangeIsTheCriteriasCheckDates()
         ' Paid 5 April for March's service: the heading gives the dates asked for.
         AssertPdf(Report("/Reports/PaymentsIntoGEARSReport/DisplayReport", "DivisionID=0&StartDate=04/05/2026&StopDate=04/06/2026&BatchNumberFrom=2&BatchNumberTo=2"),
                   "CASE{T}|4/5/2026 - 4/6/2026")
     End Sub
 
     <Fact>
-    Public Sub J195_TwoFamiliesInTwoBatchesPrintEachBatchOnce()
+    Public Sub TwoFamiliesInTwoBatchesPrintEachBatchOnce()
         ' A second family (case CASE{T}b) paid in the same batches 1 and 2: each batch prints once, with both families.
         Sql("DO $$ DECLARE f2 int := (SELECT max(""FamilyID"") + 1 FROM ""tblFamily""); k2 int := (SELECT max(""ChildID"") + 1 FROM ""tblChild""); BEGIN " &
             "INSERT INTO ""tblFamily"" SELECT (jsonb_populate_record(x, jsonb_build_object('FamilyID', f2, 'CaseNumber', 'CASE" & T & "b'))).* FROM ""tblFamily"" x WHERE ""FamilyID"" = " & Fam & "; " &
@@ -103,13 +103,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J184_DateChecks()
+    Public Sub InitialSheetChecksItsDates()
         Assert.Contains("You must enter a start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StopDate=02/13/2026"))
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/InitialSheetReport/DisplayReport", "DivisionID=0&StartDate=02/13/2026&StopDate=02/02/2026"))
     End Sub
 
     <Fact>
-    Public Sub J189_MonthlyAttendanceBillingTotals()
+    Public Sub MonthlyAttendanceBillingTotals()
         ' Two days in February (8 and 5 hours): the month's days and hours.
         AssertPdf(Report("/Reports/MonthlyAttendanceBillingReport/DisplayReport", "DivisionID=0&ProviderID={P}&AgencyOwnedCenter=2&Year=2026&Month=2&View=1"),
                   "Kid{T}, Kim|08:00 AM|01:00 PM|2|13.0000")
@@ -118,7 +118,7 @@ Public Class ReportsDTests
                   "Kid{T}, Kim|1|5.0000")
     End Sub
     <Fact>
-    Public Sub J186_J189_SubmittedAttendancePrints()
+    Public Sub SubmittedAttendancePrints()
         ' February's attendance submitted (moved to the history, as the attendance screen's submit moves it), and the
         ' family's food program eligibility waived (no band matches): the same days print, the status empty.
         Sql("SELECT ""sfrmAttendanceEntry_SubmitAttendance""(" & Kid & ", " & Prov & ", '2026-02-01', '2026-02-28'); " &
@@ -129,20 +129,20 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J186_AbsentOnlyOnTheSchedulesDays()
+    Public Sub AbsentOnlyOnTheSchedulesDays()
         ' Scheduled Mondays only: attended 2 and 3 February, A on the other Mondays (9, 16, 23), the other weekdays empty.
         Assert.Contains("Kid" & T & " X X A A A Kim", ReportsATests.Texts(Report("/Reports/MealChecklistReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=2&MealType=Lunch")))
     End Sub
 
     <Fact>
-    Public Sub J192_OutstandingInvoices_OnlyUnpaidMonths()
+    Public Sub OutstandingInvoices_OnlyUnpaidMonths()
         ' March is paid (voucher 7002), April is not: April's full-time rate is outstanding.
         AssertPdf(Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=4"), "04/2026|$50.00|Kid{T}, Kim")
         Assert.DoesNotContain("(03/2026)", Report("/Reports/OutstandingInvoicesReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"))
     End Sub
 
     <Fact>
-    Public Sub J192_TheExportButtonExportsTheUnpaidMonth()
+    Public Sub TheExportButtonExportsTheUnpaidMonth()
         Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/OutstandingInvoicesReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
         Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, export, "DivisionID=0&ProviderID=" & Prov & "&Year=2026&Month=4")))
             Assert.Contains(book.Workbook.Worksheets(1).Cells, Function(c) c.Text.Contains("Kid" & T))
@@ -150,13 +150,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J196_PaymentSummaryByMonth()
+    Public Sub PaymentSummaryPrintsEachMonth()
         AssertPdf(Report("/Reports/PaymentSummaryReport/DisplayReport", "DivisionID=0&StartDate=03/01/2026&StopDate=04/30/2026&DataSource=1&ProgramID={G}"),
                   "Fam{T}, Pat|111-22-3333|February 2026|March 2026|1784.5600")
     End Sub
 
     <Fact>
-    Public Sub J197_PaymentValidation_ExcessPercentage()
+    Public Sub PaymentValidation_ExcessPercentage()
         ' Voucher 7002 pays 550 for 5 units at 100: 10% over; 7001 pays exactly its rate × units.
         Dim file = Report("/Reports/PaymentValidationReport/DisplayReport", "DivisionID=0&ExcessPercentage=5&ProgramID={G}")
         AssertPdf(file, "7002|550.0000|500.00|10.00")
@@ -165,7 +165,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J202_BudgetProjection_ProjectedFromTheScheduleBesideThePayments()
+    Public Sub BudgetProjection_ProjectedFromTheScheduleBesideThePayments()
         ' Mondays at 50 a day: January to June 2026 projected (4, 4, 5, 4, 4, 5 Mondays); paid 1234.56 for February and 550 for
         ' March, 300 queued for March: revised, the payments and queue and the projection of the other months.
         Dim criteria = "StartDate=07/01/2025&StopDate=06/30/2026&DivisionID=0&FamilyID=0&ChildID=0&ProgramID={G}&ProgramGroupID=0&ScheduleID=0" &
@@ -179,13 +179,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J203_ProjectionSummary_ActualAndRemaining()
+    Public Sub ProjectionSummary_ActualAndRemaining()
         ' Paid 1234.56 + 550 since July, 300 queued; April to June remain at the schedule's full-time rate of 50 a month.
         AssertPdf(Report("/Reports/ProjectionSummaryReport/DisplayReport", "DivisionID=0&ProgramID={G}&Year=2026&Month=3"), "1784.5600|300.0000|150.0000")
     End Sub
 
     <Fact>
-    Public Sub J212_ProviderPaymentRequests_SheetsPrintedBeforeCountOnlyWhenAsked()
+    Public Sub ProviderPaymentRequests_SheetsPrintedBeforeCountOnlyWhenAsked()
         ' February has an attendance sheet already: only March is requested, unless previously printed ones are included.
         Dim criteria = "DivisionID=0&ProviderID={P}&StartMonth=2&StartYear=2026&StopMonth=3&StopYear=2026"
         AssertPdf(Report("/Reports/ProviderPaymentRequestReport/DisplayReport", criteria), "Kim Kid{T}|Pat Fam{T}|March 2026|50.0000|CASE{T}")
@@ -198,20 +198,20 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J212_TheRequestsPageOpensTheCountByProviderPage()
+    Public Sub TheRequestsPageOpensTheCountByProviderPage()
         Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ProviderPaymentRequestReport"), "href=""([^""]+/CountByProvider)""").Groups(1).Value
         AssertPdf(CallForm(Site, Site.GetPage(link), "PrintCountByProviderReport", "ProviderID", Prov.ToString(), "StartMonth", "2", "StartYear", "2026",
                            "StopMonth", "3", "StopYear", "2026"), "Provider {T}|1")
     End Sub
 
     <Fact>
-    Public Sub J181_TheRecordsPageOpensTheCenterBasedReport()
+    Public Sub TheRecordsPageOpensTheCenterBasedReport()
         Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/ImmunizationRecordReport"), "href=""([^""]+/CenterBasedCriteria)""").Groups(1).Value
         Assert.Contains("Kid" & T, CallForm(Site, Site.GetPage(link), "DisplayReport_CenterBased", "ProviderID", Prov.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026"))
     End Sub
 
     <Fact>
-    Public Sub J183_IndependentContractors_TotalAgainstMinimum()
+    Public Sub IndependentContractors_TotalAgainstMinimum()
         ' Paid 1234.56 + 550 in 2026: listed over a minimum of 1700, not over 2000; the export prints the same in capitals.
         Dim criteria = "DivisionID=0&StartDate=01/01/2026&StopDate=12/31/2026&ReportDate=12/31/2026&MinimumPaymentAmount="
         AssertPdf(Report("/Reports/IndependentContractorReport/DisplayReport", criteria & "1700"), "Provider {T}|Payee {T}|99-{T}|1784.5600|12/31/2026")
@@ -221,7 +221,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J198_PendingCases_DaysPendingAndStatusFilter()
+    Public Sub PendingCases_DaysPendingAndStatusFilter()
         ' Received 2026-01-05, completed 2026-01-25: 20 days; not listed among the applications still pending.
         Dim criteria = "DivisionID=0&StatusCode=PD{T}&StartDate=01/01/2026&StopDate=01/31/2026"
         AssertPdf(Report("/Reports/PendingCasesReport/DisplayReport", criteria), "Fam{T}, Pat|CASE{T}|Program {T}|Completed|20")
@@ -229,7 +229,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J182_IncomeCalculationSheet_FromTheFormAndFromTheFamily()
+    Public Sub IncomeCalculationSheet_FromTheFormAndFromTheFamily()
         Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
         Dim texts = "Pat Fam{T}|Wages {T}|Description: Pay 1 {T}|Amount: $1,500.00|Amount: $900.00|$2,400.00"
         AssertPdf(Report("/Reports/IncomeCalculationSheetReport/DisplayReport", "IncomeFeeID=" & income), texts)
@@ -237,14 +237,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J182_TheIncomeRecordsPageLinksItsCalculationSheet()
+    Public Sub TheIncomeRecordsPageLinksItsCalculationSheet()
         Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
         Dim link = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/CaseManagement/FamilyIncomeFeeHistory/Show/" & income), "href=""([^""]+DisplayReport2[^""]+)""").Groups(1).Value
         AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, Net.WebUtility.HtmlDecode(link), Nothing)), "Pat Fam{T}|Wages {T}")
     End Sub
 
     <Fact>
-    Public Sub J188_SavedApplicationSignedAndFiledInTheFamilyDocuments()
+    Public Sub SavedApplicationSignedAndFiledInTheFamilyDocuments()
         Dim criteria = "FamilyID={F}&EffectiveDate=03/02/2026&ApplicationType=1&PrintAddress=1"
         ' The page calls the saves in place (a number, nothing), as the signature's page its save (JSON).
         Dim page = Site.GetPage("/Reports/MELRATIA9600Report")
@@ -263,7 +263,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J200_PreviewAReportClassByName()
+    Public Sub PreviewAReportClassByName()
         Assert.Contains("name=""ReportName""", Site.GetPage("/Reports/PreviewReport"))
         AssertPdf(Report("/Reports/PreviewReport/DisplayReport", "ReportName=AttendanceSheetReport_Calendar"), "ENROLLMENT/ATTENDANCE AGREEMENT")
         Assert.Contains("NoSuchReport not found!", Report("/Reports/PreviewReport/DisplayReport", "ReportName=NoSuchReport"))
@@ -276,14 +276,14 @@ Public Class ReportsDTests
     <InlineData("DisplayReport", "&ReportFormat=5", "300.0000|1")>
     <InlineData("DisplayPreVoucherDuplicateReport", "", "Provider {T}|Kid{T}, Kim|7002|3/1/2026")>
     <InlineData("PrintPreVoucherErrorReport", "", "Provider {T}|AP{T}|MISSING")>
-    Public Sub J201_PreVoucherReportsOfTheQueue(action As String, format As String, texts As String)
+    Public Sub PreVoucherReportsOfTheQueue(action As String, format As String, texts As String)
         ' One payment of 5 units at 60 waits for March, which voucher 7002 pays already; its program has no GL data.
         AssertPdf(Report("/Reports/PreVoucherReport/" & action, "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2" &
                          "&OnHold=2&SortBy=0&ProviderPageBreak=false" & format), texts)
     End Sub
 
     <Fact>
-    Public Sub J201_ChildAndRateLinesTotalTheirGroup()
+    Public Sub ChildAndRateLinesTotalTheirGroup()
         ' A second queued line of the child at the same rate (120 for March 20-25) and one at 35 between them (70 for March
         ' 10-15): the summary's child line prints the three lines' 490, the detail summary's rate line the 60 group's 7 units
         ' and 420 as one row (not split by the 35 row), neither line's own.
@@ -304,7 +304,7 @@ Public Class ReportsDTests
     <Theory>
     <InlineData("(30, 2, false, 'Z'), (40, 5, false, 'Second')", "Payee {T}|360.0000|Second {T}|200.0000")>
     <InlineData("(30, 2, false, ''), (35, 2, true, '')", "Payee {T}|360.0000|Pat Fam{T}|70.0000")>
-    Public Sub J201_EachPayeePrintsOnceWithItsTotal(lines As String, totals As String)
+    Public Sub EachPayeePrintsOnceWithItsTotal(lines As String, totals As String)
         ' Beside the provider's 300 (Q{T}, 60 x 5) a line of its 60 (30 x 2), in a second program (Z) with a second provider's
         ' 200 in the first, or with the family's 70 paid to it: each payee prints once with its total, in every layout.
         Sql($"DO $$ DECLARE pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); z int; BEGIN
@@ -328,13 +328,13 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J201_PaymentEntryPreVoucherAndErrorCheck()
+    Public Sub PaymentEntryPreVoucherAndErrorCheck()
         AssertPdf(Report("/Reports/PreVoucherReport/DisplayReport_ProviderPaymentEntry", "StartDate=03/01/2026&StopDate=03/31/2026"), "Kim Kid{T}|CASE{T}")
         Assert.Contains("""error"":false", Report("/Reports/PreVoucherReport/CheckPreVoucherErrorReport", "DivisionID=0"))
     End Sub
 
     <Fact>
-    Public Sub J201_TheQueuesPagesPrintTheErrorsAndDuplicatesAndCheckBeforePosting()
+    Public Sub TheQueuesPagesPrintTheErrorsAndDuplicatesAndCheckBeforePosting()
         Dim print = Site.GetPage("/ProviderPayment/ProviderPaymentQueue/ShowCriteriaForm")
         Dim criteria = "DivisionID=0&ProviderID_Criteria={P}&MethodOfPayment=0&PayFamily=2&fixedPayments=2&OnHold=2&SortBy=0&ProviderPageBreak=false"
         For Each b In {"Print pre-voucher errors|Provider {T}|AP{T}|MISSING", "Print duplicate payments|Provider {T}|Kid{T}, Kim|7002"}
@@ -358,7 +358,7 @@ Public Class ReportsDTests
     <InlineData("PreVoucherReportFormat", "4", "DisplayReport", "DivisionID=0&ProviderID_Criteria={P}&PayFamily=2&fixedPayments=2&OnHold=2&ReportFormat=2", "Fam{T}, Pat|Kid{T}, Kim|Q{T}|03/2026|AP{T}|300.0000")>
     <InlineData("PreVoucherTSReportFormat", "2", "DisplayReport_ProviderPaymentEntry", "StartDate=04/01/2026&StopDate=04/30/2026", "04/2026|Provider {T}|AP{T}|Kid{T}, Kim|Program {T}|03/2026|300.0000")>
     <InlineData("NineDataElementsFormat", "2", "/Reports/NineDataElementsReport/DisplayReport", "FamilyID={F}&EffectiveDate=03/02/2026&Excludefrom9600=false", "Pat Fam{T}|Kim Kid{T}|8.0000|Wages {T}|2400.0000|Acme {T}|Provider {T}|50.0000")>
-    Public Sub J190_J201_LayoutOfTheOption(optionName As String, value As String, action As String, criteria As String, texts As String)
+    Public Sub PreVoucherAndNineDataElementsLayoutsOfTheOption(optionName As String, value As String, action As String, criteria As String, texts As String)
         Dim before = Sql($"SELECT ""OptionValue"" FROM ""tlkpOption"" WHERE ""OptionName"" = '{optionName}'")
         Sql($"UPDATE ""tlkpOption"" SET ""OptionValue"" = '{value}' WHERE ""OptionName"" = '{optionName}'")
         Try
@@ -375,7 +375,7 @@ Public Class ReportsDTests
     <InlineData("3", "Payee {T}|Fam{T}, Pat|Kid{T}, Kim|550.0000|50.0000")>
     <InlineData("4", "April 2026|600.0000|50.0000|550.0000")>
     <InlineData("5", "Program {T}|600.0000|50.0000|550.0000")>
-    Public Sub J194_PaymentInvoiceVoucherLayouts_FeesTakenOffTheCost(format As String, texts As String)
+    Public Sub PaymentInvoiceVoucherLayouts_FeesTakenOffTheCost(format As String, texts As String)
         ' April's voucher pays 550 for March, whose family fee is 50: the cost of care is 600.
         AssertPdf(Report("/Reports/PaymentInvoice_VoucherReport/DisplayReport", "ReportFormat=" & format &
                          "&DivisionID=0&ProviderID={P}&VoucherStartDate=04/01/2026&VoucherStopDate=04/30/2026"), texts)
@@ -384,7 +384,7 @@ Public Class ReportsDTests
     <Theory>
     <InlineData("0", "March 2026 Month of Payment: 2 Number of Providers: 2469.1200 Provider Total:.*April 2026 Month of Payment: 2 Number of Providers: 1100.0000 Provider Total:")>
     <InlineData("2", "^(?!.*LIST P{T}b .*LIST P{T} ).*LIST P{T} .*LIST P{T}b ")>
-    Public Sub J194_TwoProvidersInTwoMonthsPrintEachGroupOnce(format As String, pattern As String)
+    Public Sub TwoProvidersInTwoMonthsPrintEachGroupOnce(format As String, pattern As String)
         ' Provider {T}b paid as ours in March and April, in program P{T}b; both programs in one group: the pay voucher prints each month
         ' once with both providers, the payment list each program once with both months.
         Sql("DO $$ DECLARE p2 int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g2 int := (SELECT max(""ProgramID"") + 1 FROM ""tblProgram""); " &
@@ -404,7 +404,7 @@ Public Class ReportsDTests
     <Theory>
     <InlineData("0")>
     <InlineData("1")>
-    Public Sub J194_MonthFooterCountsThatMonthsProviders(format As String)
+    Public Sub MonthFooterCountsThatMonthsProviders(format As String)
         ' Provider {T}b is paid only April's voucher, in our program: March's footer counts one provider, April's two.
         Sql("INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(x, jsonb_build_object('ProviderID', (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""), " &
             "'ProviderName', 'Provider " & T & "b'))).* FROM ""tblProvider"" x WHERE ""ProviderID"" = " & Prov & "; " &
@@ -416,7 +416,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J194_PaymentStatementSumsEachFamilysSubTotalFeesAndTotal()
+    Public Sub PaymentStatementSumsEachFamilysSubTotalFeesAndTotal()
         ' A second family at the provider, paid April's 550 with no fee: the provider and the month print 600 + 550 less 50 = 1100.
         Sql("DO $$ DECLARE f2 int := (SELECT max(""FamilyID"") + 1 FROM ""tblFamily""); k2 int := (SELECT max(""ChildID"") + 1 FROM ""tblChild""); BEGIN " &
             "INSERT INTO ""tblFamily"" SELECT (jsonb_populate_record(x, jsonb_build_object('FamilyID', f2, 'PrimaryLastName', 'Fam" & T & "b'))).* FROM ""tblFamily"" x WHERE ""FamilyID"" = " & Fam & "; " &
@@ -428,7 +428,7 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J199_PersonalRightsHeaderPrintsOnTheForm()
+    Public Sub PersonalRightsHeaderPrintsOnTheForm()
         ' The division's header is opened from the report's page and saved with its form.
         Dim header = CallForm(Site, Site.GetPage("/Reports/PersonalRightsReport"), "ModifyHeader", "id", "1")
         Assert.Contains("Header was successfully updated.", CallForm(Site, header, "SaveHeader",
@@ -439,14 +439,14 @@ Public Class ReportsDTests
     End Sub
 
     <Fact>
-    Public Sub J206_EnrollmentShareOfMaximum()
+    Public Sub EnrollmentShareOfMaximum()
         ' One child scheduled against a maximum of 4.
         AssertPdf(Report("/Reports/providerEnrollmentCountReport/DisplayReport", "DivisionID=0&ProviderID={P}&Year=2026&Month=3"), "Provider {T}|4|0.2500|0.25")
         Assert.Contains("name=""Year"" data-required=""data-required""", Site.GetPage("/Reports/providerEnrollmentCountReport"))
     End Sub
 
     <Fact>
-    Public Sub J209_ProviderNoticesInBulkAndOneCertificatesRequestForDocumentation()
+    Public Sub ProviderNoticesInBulkAndOneCertificatesRequestForDocumentation()
         Dim criteria = "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat="
         AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport", criteria & "0&EffectiveDate=03/02/2026"), "Kim Kid{T}|Provider {T}|Monday|3/2/2026")
         AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport", criteria & "1&EffectiveDate=12/31/2026"), "Kim Kid{T}|Pat Fam{T}|Provider {T}")
@@ -457,13 +457,13 @@ Public Class ReportsDTests
 
     ''' <summary>The termination notices in bulk in the GARNOBEX layout (ProviderNOAFormat 7), which reads its certificate's children.</summary>
     <Fact>
-    Public Sub J209_ProviderTerminationNoticesInBulkInTheGARNOBEXLayout()
+    Public Sub ProviderTerminationNoticesInBulkInTheGARNOBEXLayout()
         ChildProviderData.WithOption("ProviderNOAFormat", "7", Sub() AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReport",
             "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat=1&EffectiveDate=12/31/2026"), "Pat Fam{T}|Kim Kid{T}"))
     End Sub
 
     <Fact>
-    Public Sub J210_NonOperationalDays_CountedPerProvider()
+    Public Sub NonOperationalDays_CountedPerProvider()
         Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
         AssertPdf(file, "Closed {T}|Holiday {T}|1")
         Assert.DoesNotContain("Memorial", file)

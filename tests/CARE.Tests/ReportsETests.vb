@@ -123,12 +123,12 @@ Public Class ReportsETests
     <InlineData("Stage1InvoicingReport/DisplayMonthlyActivityDPPReport", "DivisionID=0&StartDate=2/1/2026&StopDate=2/28/2026", "X{T}|Lone{T}|P2{T}")>
     <InlineData("SubsidizedProviderReport/DisplayReport", "DivisionID=1&VoucherDateFrom=3/1/2026&VoucherDateTo=3/31/2026&DataSource=1", "Provider {T}|032026|P{T}")>
     <InlineData("SMSUtilityReport/DisplayExceptionReport", "StartDate=2/1/2026&StopDate=2/28/2026&StatusID=1", "M{T}|Pat Fam{T}|555{Fam}")>
-    Public Sub J213_J243_ReportsPrintTheirRows(path As String, form As String, texts As String)
+    Public Sub ReportsPrintTheirRows(path As String, form As String, texts As String)
         AssertPdf(Report("/Reports/" & path, form), texts)
     End Sub
 
     <Fact>
-    Public Sub J240_VoucherHistoryFootersCountTheChildrenFamiliesAndProviders()
+    Public Sub VoucherHistoryFootersCountTheChildrenFamiliesAndProviders()
         ' The provider's three lines are of one child, one family and one provider, in every layout that prints the counts.
         For Each grouping In {1, 2, 3, 4, 5}
             Dim file = Report("/Reports/VoucherHistoryReport/DisplayReport", "ReportDate=12/1/2026&DivisionID=1&DataSource=1&FiscalStartDate=7/1/2025&FiscalStopDate=6/30/2026&ProviderID={Prov}&ReportFormat=" & grouping)
@@ -142,7 +142,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J213_J243_CriteriaFormsOpen()
+    Public Sub CriteriaFormsOpen()
         For Each form In {"VoidedPaymentReport", "WaivedFeeReport", "RateBookReport", "RegionalMarketRateReport", "SchoolDistrictReport",
                           "SecurityObjectComparisonReport", "RestrictedRightsReport", "SMSUtilityReport", "RateBookAgingReport",
                           "ProviderPaymentWaivedDelinquentFeeReport", "TrustlineReport", "VoucherExportFileSummaryReport", "YTDAccrualReport", "VoucherHistoryReport", "RateTypeExceptionReport", "RMRExceptionReport",
@@ -160,7 +160,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J214_J237_DateChecksComeBackAsMessages()
+    Public Sub DateChecksComeBackAsMessages()
         Assert.Contains("Stop date must be on or after start date.", Report("/Reports/VoidedPaymentReport/DisplayReport", "DivisionID=1&DataSource=1&StartDate=4/30/2026&StopDate=4/1/2026"))
         Assert.Contains("You must enter a beginning effective date.", Report("/Reports/WaivedFeeReport/DisplayReport", "DivisionID=1&StopDate=4/1/2026"))
     End Sub
@@ -174,7 +174,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J213_StatisticalExportHasALineAPaymentAndTheFamilyFeeWhenChecked()
+    Public Sub StatisticalExportHasALineAPaymentAndTheFamilyFeeWhenChecked()
         Dim criteria = "DivisionID=1&DataSource=0&ServiceDateFrom=2/1/2026&ServiceDateTo=2/28/2026&FileName=Statistics.csv&isExcelExport=1"
         Dim line = Fill(",""PROVIDER {T}"",CENTER {T},95000,{Kid},3,P{T},02/2026,2.0000,1234.5600")
         Dim csv = Report("/Reports/ProviderPaymentStatisticalExportReport/Export", criteria & "&IncludeFamilyFee=true")
@@ -184,7 +184,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J213_TheExportIsCheckedForDataBeforeItPosts()
+    Public Sub TheStatisticalExportIsCheckedForDataBeforeItPosts()
         Dim check = System.Text.RegularExpressions.Regex.Match(Net.WebUtility.HtmlDecode(Site.GetPage("/Reports/ProviderPaymentStatisticalExportReport")), """url"":""([^""]+)"",""ok"":true").Groups(1).Value
         Dim criteria = "DivisionID=1&DataSource=0&ServiceDateFrom=2/1/2026&ServiceDateTo=2/28/2026&isExcelExport=1"
         Assert.Equal("True", Site.Fetch(Site.Cookies, check, criteria))
@@ -192,14 +192,14 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J217_RankExportHoldsTheRankedFamiliesInTheRankRange()
+    Public Sub RankExportHoldsTheRankedFamiliesInTheRankRange()
         Dim criteria = "DivisionID=1&FamilyID={Fam}&StartDate=1/1/2026&StopDate=12/31/2026&isExcelExport=1&RankStart="
         Assert.Contains(Fill("2,{Fam},Fam{T},Pat,2345.6700,3,1/1/2026,{Kid},Kid{T},Kim,3/1/2022,"), Report("/Reports/RankReport/DisplayReport", criteria & "2"))
         Assert.DoesNotContain("Kid" & T, Report("/Reports/RankReport/DisplayReport", criteria & "3"))
     End Sub
 
     <Fact>
-    Public Sub J222_DashboardListsTheRemindersOfTheUsersSpecialistsWithinTheNotice()
+    Public Sub DashboardListsTheRemindersOfTheUsersSpecialistsWithinTheNotice()
         ' Linked to the test's specialist with 30 days' notice, the administrator sees its reminders due in 5 days (and the overdue one).
         Dim specialist = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")
         Sql("INSERT INTO ""tlnkSpecialistUser"" (""SpecialistID"", ""UserID"", ""ExpirationNotice"") VALUES (" & specialist & ", 1, 30)")
@@ -214,7 +214,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J222_TheDashboardPrintsItsReminders()
+    Public Sub TheDashboardPrintsItsReminders()
         Dim specialist = Sql("SELECT ""SpecialistID"" FROM ""tlkpSpecialist"" WHERE ""LastName"" = 'Spec" & T & "'")
         Sql("INSERT INTO ""tlnkSpecialistUser"" (""SpecialistID"", ""UserID"", ""ExpirationNotice"") VALUES (" & specialist & ", 1, 30)")
         Try
@@ -229,7 +229,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J228_SignInSheetLayoutsOfTheSystemOption()
+    Public Sub SignInSheetLayoutsOfTheSystemOption()
         Dim criteria = "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"
         For Each layout In {"1|Kid{T}, Kim|Pickup Time", "2|Kid{T}, Kim|Pat Fam{T}|Mon 2/2"}
             Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '" & layout.Split("|"c)(0) & "' WHERE ""OptionName"" = 'SignInSheetFormat'")
@@ -242,7 +242,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J241_PreExportErrorsAndChecks()
+    Public Sub PreExportErrorsAndChecks()
         ' Without an AP ID the provider's unexported garnishment line is an export error: the JSON check says so when the option asks.
         Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
         AssertPdf(Report("/Reports/VoucherReport/PrintVoucherErrorReport", "DivisionID=1&ProviderID={Prov}"), "Provider {T}|7004|No AP ID")
@@ -257,7 +257,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J241_TheHistoryPagesPrintErrorsAndGarnishmentsAndCheckBeforeTheExport()
+    Public Sub TheHistoryPagesPrintErrorsAndGarnishmentsAndCheckBeforeTheExport()
         Sql("UPDATE ""tblProvider"" SET ""ProviderAPID"" = NULL WHERE ""ProviderID"" = " & Prov)
         Dim print = Site.GetPage("/ProviderPayment/ProviderPaymentHistory/ShowCriteriaForm")
         Dim action = Function(label As String) System.Text.RegularExpressions.Regex.Match(print, "value=""" & label & """ formaction=""([^""]+)""").Groups(1).Value
@@ -273,7 +273,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J238_NorrodexExportSummaryOfTheSystemOption()
+    Public Sub NorrodexExportSummaryOfTheSystemOption()
         Sql("UPDATE ""tblProgram"" SET ""GLNumber"" = 'GL" & T & "', ""CostCenter"" = 'CC" & T & "' WHERE ""ProgramName"" = 'Program " & T & "'")
         Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '21' WHERE ""OptionName"" = 'VoucherExportFormat'")
         Try
@@ -285,7 +285,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J241_ABatchOfTwoProvidersTotalsOnceAndListsOnlyTheGarnishmentWithheld()
+    Public Sub ABatchOfTwoProvidersTotalsOnceAndListsOnlyTheGarnishmentWithheld()
         ' A batch of 1,236.00 to this provider (its 1,000.00 in lines of 100 for 2/1-2/10 and 2/21-2/28 and one of 50 between
         ' them) and a second, 123.60 withheld from this one and paid to the second, as the posting writes it.
         Dim batch = Sql(Fill("DO $$ DECLARE b int := (SELECT max(""BatchID"") + 1 FROM ""tblAPLedger""); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); g int; BEGIN
@@ -329,7 +329,7 @@ Public Class ReportsETests
     End Function
 
     <Fact>
-    Public Sub J241_TwoProvidersInTwoBatchesPrintEachBatchOnceSortedByName()
+    Public Sub TwoProvidersInTwoBatchesPrintEachBatchOnceSortedByName()
         ' This provider and a second, each paid 1,234.56 in each of two batches: sorted by provider name, each batch prints once
         ' with both providers' 2,469.12.
         Dim last = Batches("(0, 1, {Prov}, 1234.56, 0), (0, 2, NULL, 1234.56, 0), (1, 3, {Prov}, 1234.56, 0), (1, 4, NULL, 1234.56, 0)")
@@ -339,7 +339,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J241_AFamilyPaidVoucherPrintsAsItsOwnPayeeSortedByName()
+    Public Sub AFamilyPaidVoucherPrintsAsItsOwnPayeeSortedByName()
         ' The provider paid 300.00 for the child and the family 150.00 in one batch, the family's line its own voucher (as
         ' sinsAPLedger writes it): sorted by provider name, each payee prints its own block and total, in every layout.
         Dim last = Batches("(0, 1, {Prov}, 300, 0), (0, 2, {Prov}, 150, 1)")
@@ -353,7 +353,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J241_VoucherAndCheckLayoutsOfTheSystemOptions()
+    Public Sub VoucherAndCheckLayoutsOfTheSystemOptions()
         Dim checks = "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"
         For Each layout In {"VoucherReportFormat|0|2|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kim Kid{T}|P{T}|617.2800",
                             "VoucherReportFormat|0|3|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kid{T}, Kim|New program {T}|-20.2500",
@@ -379,7 +379,7 @@ Public Class ReportsETests
     <InlineData(7, 1, 30, "", "**VOID**=1")>
     <InlineData(1, 1, 1, "", "One Thousand Two Hundred Thirty-Four and 56/100=1")>
     <InlineData(1, 1, 1, "&Address=2", "Mail {T}=0|Town{T}, CA 95000=1")>
-    Public Sub J086_J089_J241_ChecksPrintInTheLayoutOfTheCheckFormat(format As Integer, vouchers As Integer, lines As Integer, form As String, counts As String)
+    Public Sub ChecksPrintInTheLayoutOfTheCheckFormat(format As Integer, vouchers As Integer, lines As Integer, form As String, counts As String)
         Sql("UPDATE ""tblProvider"" SET ""MailAddress1"" = 'Mail " & T & "' WHERE ""ProviderID"" = " & Prov)
         Dim last = Batches(String.Join(", ", From v In Enumerable.Range(1, vouchers), l In Enumerable.Range(1, lines)
                                              Select $"(0, {v}, {{Prov}}, {If(lines > 1, "25.50", If(v = 1, "1234.56", "456.78"))}, 0)"))
@@ -396,7 +396,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J127_EachBankAccountsFooterTotalsItsOwnChecks()
+    Public Sub EachBankAccountsFooterTotalsItsOwnChecks()
         ' Checks of 1,234.56 and 550.00 in the world's bank account, one of 100.00 in none: the bank's footer totals 1,784.56.
         Dim bank = Sql("SELECT ""BankAccountID"" FROM ""tlkpBankAccount"" WHERE ""Description"" = 'Bank " & T & "'")
         For Each run In {"(0, 1, {Prov}, 1234.56, 0), (0, 2, {Prov}, 550, 0)|&CheckBankAccountID=" & bank, "(0, 3, {Prov}, 100, 0)|"}
@@ -407,7 +407,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J228_TheLANDALIASheetNumbersThePageWithinTheDay()
+    Public Sub TheLANDALIASheetNumbersThePageWithinTheDay()
         Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'SignInSheetFormat'")
         Try
             Assert.Matches("\(Kid" & T & ", Kim\) Tj[^(]*\(1\) Tj", Report("/Reports/SignInSheetReport/DisplayReport", "DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/2/2026&StopDate=2/6/2026&SortBy=1&ReportFormat=1"))
@@ -417,7 +417,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J226_J230_ExportsHoldTheRows()
+    Public Sub ExportsHoldTheRows()
         ' Each page's own export form and button.
         Dim csv = CallForm(Site, Site.GetPage("/Reports/SSAMonthlyChildCareReport"), "SSAMonthlyChildCareReport/ExportReport", "DivisionID", "1",
                            "ScheduleEffectiveDateFrom", "2/1/2026", "ScheduleEffectiveDateTo", "2/28/2026", "UseMainAddress", "1", "isExcelExport", "1")
@@ -431,21 +431,21 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J225_TheRostersExportButtonExportsTheChildren()
+    Public Sub TheRostersExportButtonExportsTheChildren()
         Dim export = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/RosterReport"), "formaction=""([^""]+)"" value=""Export""").Groups(1).Value
         AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, export, Fill("ReportFormat=1&DivisionID=1&ProviderID={Prov}&AgencyOwnedCenter=0&StartDate=2/1/2026&StopDate=2/28/2026&SortBy=1"))),
                   "Provider {T}|Kid{T}, Kim")
     End Sub
 
     <Fact>
-    Public Sub J229_TheSMSPageOpensTheExceptionsCriteria()
+    Public Sub TheSMSPageOpensTheExceptionsCriteria()
         Dim exceptions = CallForm(Site, Site.GetPage("/Reports/SMSUtilityReport"), "/Criteria", "id", "1", "PhoneNumbers", "555" & Fam)
         Assert.Contains("555" & Fam, exceptions)
         AssertPdf(CallForm(Site, exceptions, "DisplayExceptionReport", "StartDate", "2/1/2026", "StopDate", "2/28/2026", "StatusID", "1"), "M{T}|Pat Fam{T}|555{Fam}")
     End Sub
 
     <Fact>
-    Public Sub J230_TheSchoolsTracksFillTheTrackList()
+    Public Sub TheSchoolsTracksFillTheTrackList()
         Dim school = Sql("SELECT ""SchoolID"" FROM ""tblSchool"" WHERE ""SchoolName"" = 'School " & T & "'")
         Sql("INSERT INTO ""tlkpSchoolTrack"" (""SchoolTrackID"", ""SchoolTrack"", ""SchoolID"", ""Inactive"") SELECT coalesce(max(""SchoolTrackID""), 0) + 1, 'Track " & T & "', " & school & ", false FROM ""tlkpSchoolTrack""")
         Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SSAMonthlyChildCareReport"), "data-fill=""([^""]+)""[^>]*data-on=""SchoolID""").Groups(1).Value
@@ -453,7 +453,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J233_TheStatusListFollowsTheFormatAndTheExportButtonExports()
+    Public Sub TheStatusListFollowsTheFormatAndTheExportButtonExports()
         Dim page = Site.GetPage("/Reports/StatusNoteReport")
         Dim statuses = System.Text.RegularExpressions.Regex.Match(page, "data-fill=""([^""]+)""[^>]*data-on=""ReportFormat""").Groups(1).Value
         Assert.Contains("""Waiting " & T & """:""", Site.GetPage(statuses & "?statusCategory=2"))
@@ -464,7 +464,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J242_WaivedFeeExportHoldsTheRows()
+    Public Sub WaivedFeeExportHoldsTheRows()
         Site.GetPage("/Reports/WaivedFeeReport")
         Dim form = "DivisionID=1&ProgramGroupID=0&StartDate=1/1/2026&StopDate=12/31/2026"
         Using book As New OfficeOpenXml.ExcelPackage(New MemoryStream(Site.FetchBytes(Site.Cookies, "/Reports/WaivedFeeReport/ExportReport", form)))
@@ -475,7 +475,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J232_MasterListComparesCareWithTheImport()
+    Public Sub MasterListComparesCareWithTheImport()
         ' The county's row has other dates than the schedule (which has no stop), and its second row matches no CARE child.
         ' Its form offers the export format that it reads, the first chosen as the page comes.
         Assert.Matches("action=""/Reports/Stage1InvoicingReport/DisplayMasterListReport""[^>]*>((?!</form>)[\s\S])*<select id=""isExcelExport"" name=""isExcelExport"">\s*<option value=""1"">", Site.GetPage("/Reports/Stage1InvoicingReport"))
@@ -485,7 +485,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J234_SubsidizedProviderExportAndItsHeader()
+    Public Sub SubsidizedProviderExportAndItsHeader()
         ' The division's header is opened from the report's page and saved with its form.
         Dim header = CallForm(Site, Site.GetPage("/Reports/SubsidizedProviderReport"), "ModifyHeader", "id", "1")
         Assert.Contains("value=""V" & T & """", CallForm(Site, header, "SaveHeader", "VendorNumber", "V" & T))
@@ -497,7 +497,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J234_TheProviderTypesListFollowsTheLicensedChoice()
+    Public Sub TheProviderTypesListFollowsTheLicensedChoice()
         Dim fill = System.Text.RegularExpressions.Regex.Match(Site.GetPage("/Reports/SubsidizedProviderReport"), "data-fill=""([^""]+)""[^>]*data-on=""ExcludeLicensedProvider""").Groups(1).Value
         Assert.Contains(""":""Center " & T & """", Site.GetPage(fill & "?ExcludeLicensed=false"))
         ' The page comes with licensed providers excluded, and the list with the types of that choice.
@@ -508,7 +508,7 @@ Public Class ReportsETests
     End Sub
 
     <Fact>
-    Public Sub J220_RateTypeExceptionsListTheCheckedRateTypes()
+    Public Sub RateTypeExceptionsListTheCheckedRateTypes()
         ' The schedule's line becomes hourly (rate type 1): listed with Hourly checked, not with Daily alone.
         Sql("UPDATE ""tblScheduleDetail"" SET ""RateTypeID"" = 1 WHERE ""ScheduleID"" = (SELECT ""ScheduleID"" FROM ""tblSchedule"" WHERE ""ChildID"" = " & Kid & ")")
         Dim criteria = "DivisionID=1&EffectiveDate=3/1/2026&SortBy=1&"
