@@ -104,14 +104,13 @@ Public Class ReportsCTests
     <Fact>
     Public Sub TwoExportMonthsPrintEachMonthOnce()
         ' Our voucher's line again as the next voucher, exported in April, and as the one after, exported in March: March prints once, both its vouchers under it.
-        Dim v = CInt(Voucher)
         Sql("INSERT INTO ""tblAPLedger"" SELECT (jsonb_populate_record(l, jsonb_build_object('LedgerID', (SELECT max(""LedgerID"") FROM ""tblAPLedger"") + i, " &
-            "'VoucherID', l.""VoucherID"" + i, 'ExportDate', CASE i WHEN 1 THEN '2026-04-10' ELSE '2026-03-20' END))).* FROM ""tblAPLedger"" l, generate_series(1, 2) i WHERE ""VoucherID"" = " & v)
-        Dim texts = ReportsATests.Texts(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", v.ToString(),
-            "VoucherIDTo", (v + 2).ToString(), "ProgramID", Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'").ToString(),
+            "'VoucherID', l.""VoucherID"" + i, 'ExportDate', CASE i WHEN 1 THEN '2026-04-10' ELSE '2026-03-20' END))).* FROM ""tblAPLedger"" l, generate_series(1, 2) i WHERE ""VoucherID"" = " & Voucher)
+        Dim texts = ReportsATests.Texts(Report("/Reports/FiscalVoucherExportAndTransferReport/DisplayReport", "DivisionID", "1", "DataSource", "1", "VoucherIDFrom", Voucher.ToString(),
+            "VoucherIDTo", (Voucher + 2).ToString(), "ProgramID", Sql("SELECT ""ProgramID"" FROM ""tblProgram"" WHERE ""ProgramName"" = 'Program " & T & "'").ToString(),
             "StartDate", "01/01/2026", "StopDate", "12/31/2026"))
         Assert.Single(System.Text.RegularExpressions.Regex.Matches(texts, "March, 2026 for FY 2026"))
-        Assert.Matches("March, 2026 .*" & v & " .*" & (v + 2) & " .*April, 2026 .*" & (v + 1) & " ", texts)
+        Assert.Matches("March, 2026 .*" & Voucher & " .*" & (Voucher + 2) & " .*April, 2026 .*" & (Voucher + 1) & " ", texts)
     End Sub
 
     <Fact>
