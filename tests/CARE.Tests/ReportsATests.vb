@@ -145,9 +145,9 @@ Public Class ReportsATests
                   "ProgramID", Prog.ToString(), "StartTime", "08:00", "StopTime", "16:00", "Hours", "8", "WeeklyHours", "24", "FullTimeRate", "50", "Monday", "true", "Wednesday", "true", "Friday", "true")
         Site.Fetch(Site.Cookies, route & "SaveScheduleChanges/0", "RegularCertificateNotes=&VacationCertificateNotes=&ScheduleAlerts=")
         Dim ill = Sql("SELECT min(""AbsenceTypeID"") FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'Ill'")
-        Dim up = Sql("SELECT coalesce(min(""AbsenceTypeID""), 0) FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'No show'")
-        If up = 0 Then up = Sql("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"", ""AbsenceTypeCode"", ""Excused"", ""AbsenceTypeInactive"") VALUES ('No show', 'N', false, false) RETURNING ""AbsenceTypeID""")
-        AttendanceFeeScreenTests.EnterAttendance(Site, mia, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0, "04/15/2026", up, 0)
+        Dim unexcused = Sql("SELECT coalesce(min(""AbsenceTypeID""), 0) FROM ""tlkpAbsenceType"" WHERE ""AbsenceType"" = 'No show'")
+        If unexcused = 0 Then unexcused = Sql("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"", ""AbsenceTypeCode"", ""Excused"", ""AbsenceTypeInactive"") VALUES ('No show', 'N', false, false) RETURNING ""AbsenceTypeID""")
+        AttendanceFeeScreenTests.EnterAttendance(Site, mia, Prov, "04/01/2026", "04/30/2026", "04/08/2026", ill, 0, "04/15/2026", unexcused, 0)
         Assert.Contains("""success"":""-2""", AttendanceFeeScreenTests.EnterAttendance(Site, Kid, Prov, "04/01/2026", "04/30/2026", "04/07/2026", ill, 8))
         ' April: 22 weekdays and 13 Mondays, Wednesdays and Fridays; each row's enrolled, present, excused and unexcused days
         ' first, its CDEs (full-time days) and the days of the month it was not enrolled last.
