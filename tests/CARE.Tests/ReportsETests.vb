@@ -316,7 +316,7 @@ Public Class ReportsETests
     End Sub
 
     ''' <summary>Adds ledger lines copied from voucher 7001 in new batches (v: batch offset, voucher, provider, total, PayFamily; pay is a
-    ''' second provider); the first new batch.</summary>
+    ''' second provider); the last new batch.</summary>
     Private Function Batches(values As String) As Integer
         Return CInt(Sql(Fill("DO $$ DECLARE b int := (SELECT max(""BatchID"") + 1 FROM ""tblAPLedger""); pay int := (SELECT max(""ProviderID"") + 1 FROM ""tblProvider""); BEGIN
             INSERT INTO ""tblProvider"" SELECT (jsonb_populate_record(NULL::""tblProvider"", to_jsonb(p) || jsonb_build_object('ProviderID', pay, 'ProviderName', 'Second {T}', 'PayeeName', NULL))).* FROM ""tblProvider"" p WHERE ""ProviderID"" = {Prov};
