@@ -127,19 +127,14 @@ Public Module DataGridHelper_Sorting
             ' The ID column becomes an "Action" link calling setID with the raw value, with T's
             ' full name as its class. All other cells are HTML-encoded.
             If (columnName = "ID") Then
-                Dim varIOTA As Object
-                varIOTA = String.Format("<a class=" & GetType(T).FullName & " href=""javascript:setID({0})"" id={0}>Action</a>", cellValue.ToString)
-
-                writer.Write(varIOTA)
+                writer.Write(String.Format("<a class=" & GetType(T).FullName & " href=""javascript:setID({0})"" id={0}>Action</a>", cellValue.ToString))
             Else
                 writer.Write(helper.Encode(cellValue.ToString()))
             End If
 
         ElseIf cell = CellType.Button Then
             Dim cellValue As Object = GetType(T).GetProperty(columnName).GetValue(item, Nothing)
-            Dim varIOTA As Object
-            varIOTA = String.Format("<a class=" & GetType(T).FullName & " href=""javascript:setID({0})"" id={0}>Action</a>", cellValue.ToString)
-            writer.Write(varIOTA)
+            writer.Write(String.Format("<a class=" & GetType(T).FullName & " href=""javascript:setID({0})"" id={0}>Action</a>", cellValue.ToString))
 
         End If
 
