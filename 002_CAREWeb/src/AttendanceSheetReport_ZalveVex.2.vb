@@ -93,14 +93,14 @@ Partial Public Class AttendanceSheetReport_ZalveVex
     Private Sub AttendanceSheetReport_ZalveVex_PageStart(sender As Object, e As EventArgs) Handles Me.PageStart
         ' An empty AgencyID becomes 0, so the lookup then uses key 0.
         Dim CurrentAgencyID As Integer = Utilities.DefaultIfEmpty(Fields("AgencyID").Value, 0)
-        Dim ImageByte As Image
+        Dim Logo As Image
         ' The Dictionary indexer throws KeyNotFoundException when no logo row was loaded for this
         ' agency ID.
         Dim ReportImageData As Byte() = AllAgencyLogo(CurrentAgencyID)
         ' Data of zero or one byte is not decoded, and LogoImage is cleared for this page.
         If (ReportImageData.Length > 1) Then
-            ImageByte = Image.FromStream(New System.IO.MemoryStream(ReportImageData))
-            LogoImage.Image = ImageByte
+            Logo = Image.FromStream(New System.IO.MemoryStream(ReportImageData))
+            LogoImage.Image = Logo
         Else
             LogoImage.Image = Nothing
         End If

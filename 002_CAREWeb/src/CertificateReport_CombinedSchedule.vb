@@ -79,15 +79,15 @@ Partial Public Class CertificateReport_CombinedSchedule
         ' before the cast.
         If Not Fields("Image") Is Nothing AndAlso Fields("Image").Value IsNot DBNull.Value Then
             Dim pictureData As Byte() = DirectCast(Fields("Image").Value, Byte())
-            Dim figTestRef As System.Drawing.Image
+            Dim logo As System.Drawing.Image
             ' Arrays of zero or one byte are skipped and the logo stays as designed. Any longer
             ' array must hold a valid image, or FromStream throws and stops the row.
             If pictureData.Length > 1 Then
 
                 ' GDI+ needs the source stream open for the life of the Image, so the MemoryStream
                 ' is not put in a Using block.
-                figTestRef = System.Drawing.Image.FromStream(New System.IO.MemoryStream(pictureData))
-                Me.LogoImage.Image = figTestRef
+                logo = System.Drawing.Image.FromStream(New System.IO.MemoryStream(pictureData))
+                Me.LogoImage.Image = logo
             End If
 
         End If

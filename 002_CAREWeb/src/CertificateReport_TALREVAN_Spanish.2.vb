@@ -120,9 +120,9 @@ Partial Public Class CertificateReport_TALREVAN_Spanish
                 ' for as long as the Image built from it is used, so wrapping it in Using would
                 ' break rendering.
                 Dim ImageStream As MemoryStream = New MemoryStream(ImageByte)
-                Dim ReturnValue As Image
-                ReturnValue = Image.FromStream(ImageStream)
-                Me.LogoImage.Image = ReturnValue
+                Dim Logo As Image
+                Logo = Image.FromStream(ImageStream)
+                Me.LogoImage.Image = Logo
             End If
         End If
 
