@@ -64,16 +64,16 @@ Partial Public Class CertificateReport_Bananas_Spanish
       ' The Image field may be absent from the data source or DBNull. Either case leaves the logo
       ' unchanged.
       If Fields("Image") IsNot Nothing AndAlso Fields("Image").Value IsNot DBNull.Value Then
-         Dim ImageStream As Byte()
+         Dim ImageBytes As Byte()
          Dim CurrentImage As System.Drawing.Image
 
-         ImageStream = CType(Fields("Image").Value, Byte())
+         ImageBytes = CType(Fields("Image").Value, Byte())
 
          ' A zero- or one-byte array is skipped rather than passed to the image decoder.
-         If ImageStream.Length > 1 Then
+         If ImageBytes.Length > 1 Then
             ' Image.FromStream needs its stream open for the image's lifetime, so the MemoryStream
             ' is not wrapped in Using.
-            CurrentImage = System.Drawing.Image.FromStream(New MemoryStream(ImageStream))
+            CurrentImage = System.Drawing.Image.FromStream(New MemoryStream(ImageBytes))
             LogoImage.Image = CurrentImage
          End If
 
