@@ -93,7 +93,7 @@ Partial Public Class FENVARIO8501Report
     ' A null Description raises an exception here, because ToString is called on the value
     ' directly.
     Dim desc As String = Fields("Description").Value.ToString()
-    Dim roman As Object = Fields("ChildHeader").Value
+    Dim childHeader As Object = Fields("ChildHeader").Value
     Dim isCertified As Object = Fields("Certified").Value
     Dim sectionHeader As Object = Fields("Section").Value
     Dim priorChildDays As Object = Fields("PriorPeriod").Value
@@ -138,7 +138,7 @@ Partial Public Class FENVARIO8501Report
       FiscalNonCertTotal += AdjFY
     End If
 
-    txtDescription.Value = roman & " " & desc
+    txtDescription.Value = childHeader & " " & desc
     ' A zero column E shows as "0". Other values keep up to five decimals, for example 1.25 prints
     ' as "1.25".
     If (txtColumnE.Value = 0) Then
