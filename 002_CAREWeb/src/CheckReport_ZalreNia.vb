@@ -49,18 +49,18 @@ Public Class CheckReport_ZalreNia
         printCheckNumber = CType(Me.Parameters("_PrintCheckNumber").Value, Boolean)
 
         ' If Stub Format 0 = Details; 1 = Summary/No Details
-        Dim test As Boolean = (checkStubFormat = 0)
+        Dim showDetail As Boolean = (checkStubFormat = 0)
         ' Any stub format other than 0 hides these columns for the whole run.
-        Me.lblDescription.Visible = test
-        Me.lblUnits.Visible = test
-        Me.txtUnits.Visible = test
-        Me.lblUnitsAtRate.Visible = test
-        Me.lblRate.Visible = test
-        Me.txtRate.Visible = test
-        Me.lblRateType.Visible = test
-        Me.txtRateType.Visible = test
-        Me.lblCareTime.Visible = test
-        Me.txtCareTime.Visible = test
+        Me.lblDescription.Visible = showDetail
+        Me.lblUnits.Visible = showDetail
+        Me.txtUnits.Visible = showDetail
+        Me.lblUnitsAtRate.Visible = showDetail
+        Me.lblRate.Visible = showDetail
+        Me.txtRate.Visible = showDetail
+        Me.lblRateType.Visible = showDetail
+        Me.txtRateType.Visible = showDetail
+        Me.lblCareTime.Visible = showDetail
+        Me.txtCareTime.Visible = showDetail
     End Sub
 
 End Class
