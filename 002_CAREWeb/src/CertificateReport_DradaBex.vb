@@ -82,13 +82,13 @@ Partial Public Class CertificateReport_DradaBex
         txtNoDetail.Visible = False
 
         Dim spParams As New List(Of SqlClient.SqlParameter)
-        Dim cleanData As New CAREData.DatabaseUtilities
+        Dim db As New CAREData.DatabaseUtilities
         Dim rpt As SectionReport
 
         spParams.Add(New SqlClient.SqlParameter("@criCertificateID", Parameters("@criCertificateID").Value))
         '---subCoPay---
         rpt = New CertificateReport_CoPay
-        rpt.DataSource = cleanData.ExecuteProcedureReturnDataSet("srptCertificate_CoPay", spParams.ToArray)
+        rpt.DataSource = db.ExecuteProcedureReturnDataSet("srptCertificate_CoPay", spParams.ToArray)
         ' The name must match the table name in the DataSet the procedure returns, or the
         ' subreport binds to nothing.
         rpt.DataMember = "TableName"
@@ -100,7 +100,7 @@ Partial Public Class CertificateReport_DradaBex
         spParams.Add(New SqlClient.SqlParameter("@criPaymentTypeCode", "01"))
         'regular
         rpt = New CertificateReport_DradaBex_RegularSchedule()
-        rpt.DataSource = cleanData.ExecuteProcedureReturnDataSet("srptCertificate_Schedule", spParams.ToArray())
+        rpt.DataSource = db.ExecuteProcedureReturnDataSet("srptCertificate_Schedule", spParams.ToArray())
         rpt.DataMember = "TableName"
         subRegSchedule.Report = rpt
 
@@ -110,7 +110,7 @@ Partial Public Class CertificateReport_DradaBex
         spParams(1) = New SqlClient.SqlParameter("@criPaymentTypeCode", "02")
         'vacation
         rpt = New CertificateReport_DradaBex_VacationSchedule()
-        rpt.DataSource = cleanData.ExecuteProcedureReturnDataSet("srptCertificate_Schedule", spParams.ToArray())
+        rpt.DataSource = db.ExecuteProcedureReturnDataSet("srptCertificate_Schedule", spParams.ToArray())
         rpt.DataMember = "TableName"
         subVacSchedule.Report = rpt
 
@@ -123,7 +123,7 @@ Partial Public Class CertificateReport_DradaBex
     Private Sub ProviderIDFooter_Format(sender As Object, e As EventArgs) Handles ProviderIDFooter.Format
 
         Dim spParams As New List(Of SqlClient.SqlParameter)
-        Dim cleanData As New CAREData.DatabaseUtilities
+        Dim db As New CAREData.DatabaseUtilities
         Dim rpt As SectionReport
 
         ' The RMR flag takes precedence. When both flags are set, only chkAboveRMR decides the
@@ -147,7 +147,7 @@ Partial Public Class CertificateReport_DradaBex
         spParams.Add(New SqlClient.SqlParameter("@criEffectiveDate", Date.Today))
         'Fixed fees
         rpt = New CertificateReport_FixedFees()
-        rpt.DataSource = cleanData.ExecuteProcedureReturnDataSet("srptCertificate_FixedFees", spParams.ToArray())
+        rpt.DataSource = db.ExecuteProcedureReturnDataSet("srptCertificate_FixedFees", spParams.ToArray())
         rpt.DataMember = "TableName"
         subFixedFees.Report = rpt
 
