@@ -112,12 +112,12 @@ Partial Public Class FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST112
         Dim dbData As New CAREData.DatabaseUtilities()
         ' This query runs for every record, so there is one database round trip per family
         ' printed.
-        Dim orderDetails As DataSet = dbData.ExecuteProcedureReturnDataSet("srptFamilyNOA_ELRATIA_ST112_Children", sqlParameters.ToArray())
+        Dim childrenData As DataSet = dbData.ExecuteProcedureReturnDataSet("srptFamilyNOA_ELRATIA_ST112_Children", sqlParameters.ToArray())
 
         ' A new sub-report instance is created each time, so each family's children are bound to
         ' that family's own data set.
         Children.Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST112_Children()
-        Children.Report.DataSource = orderDetails
+        Children.Report.DataSource = childrenData
         Children.Report.DataMember = "TableName"
 
     End Sub
