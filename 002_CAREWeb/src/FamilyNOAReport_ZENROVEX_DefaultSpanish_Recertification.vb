@@ -146,15 +146,15 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultSpanish_Recertification
         ' The child schedule is fetched once per report by notice ID, not once per record.
         Dim params As New List(Of SqlClient.SqlParameter)
         params.Add(New SqlClient.SqlParameter("@criNOAID", Me.Parameters("@criNOAID").Value))
-        Dim resourceSections As New FamilyNOAReport_ZENROVEX_DefaultSpanish_ChildrenSchedule
+        Dim schedReport As New FamilyNOAReport_ZENROVEX_DefaultSpanish_ChildrenSchedule
         Dim data As New CAREData.DatabaseUtilities
-        resourceSections.DataSource = data.ExecuteProcedureReturnDataSet("srptFamilyNOA_ChildSchedule", params.ToArray)
+        schedReport.DataSource = data.ExecuteProcedureReturnDataSet("srptFamilyNOA_ChildSchedule", params.ToArray)
         ' This must match the table name in the DataSet the procedure returns, or the subreport
         ' gets no rows.
-        resourceSections.DataMember = "TableName"
+        schedReport.DataMember = "TableName"
         ' The subreport must be attached here in ReportStart, before any section that contains it
         ' is rendered.
-        SubNOAChildrenScheduleSpanish.Report = resourceSections
+        SubNOAChildrenScheduleSpanish.Report = schedReport
 
         ' First-page-only output is produced by hiding GroupHeader5 and everything in it.
         If Me.Parameters("_FirstPageOnly").Value Then
