@@ -21,9 +21,9 @@ Public Class FamilyContactStatusReport
     Private Sub FamilyContactStatusReport_ReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
         ' Any nonzero @criGroupBy shows the group header and footer with their subtotals; zero
         ' hides both.
-        Dim blnTempVariable As Boolean = CBool(Convert.ToInt32(Parameters("@criGroupBy").Value))
-        GroupByHeader.Visible = blnTempVariable
-        GroupByFooter.Visible = blnTempVariable
+        Dim blnGroupBy As Boolean = CBool(Convert.ToInt32(Parameters("@criGroupBy").Value))
+        GroupByHeader.Visible = blnGroupBy
+        GroupByFooter.Visible = blnGroupBy
 
     End Sub
 End Class
