@@ -11,17 +11,17 @@ Public Class FoodProgramEligibilityReport
     End Sub
 
     Private Sub FoodProgramEligibilityReport_FetchData(sender As Object, eArgs As FetchEventArgs) Handles MyBase.FetchData
-        Dim taskStart As String = ""
+        Dim startDate As String = ""
         ' An unset start or stop date leaves its side of the range blank, e.g. only a stop date
         ' gives " - " followed by that date.
         If Me.Parameters("@criStartDate").Value IsNot Nothing And Me.Parameters("@criStartDate").Value <> "" Then
-            taskStart = Convert.ToDateTime(Me.Parameters("@criStartDate").Value).ToShortDateString
+            startDate = Convert.ToDateTime(Me.Parameters("@criStartDate").Value).ToShortDateString
         End If
-        Dim taskStop As String = ""
+        Dim stopDate As String = ""
         If Me.Parameters("@criStopDate").Value IsNot Nothing And Me.Parameters("@criStopDate").Value <> "" Then
-            taskStop = Convert.ToDateTime(Me.Parameters("@criStopDate").Value).ToShortDateString
+            stopDate = Convert.ToDateTime(Me.Parameters("@criStopDate").Value).ToShortDateString
         End If
-        Me.Fields("DateRange").Value = String.Format("{0} - {1}", taskStart, taskStop)
+        Me.Fields("DateRange").Value = String.Format("{0} - {1}", startDate, stopDate)
         ' The sort parameter must convert to a Byte (0 to 255), or this throws for every row.
         Me.Fields("ChildName").Value = Utilities.FixName(Me.Fields("FirstName").Value, Me.Fields("LastName").Value, Convert.ToByte(Me.Parameters("@criSortBy").Value))
         Me.Fields("EligibilityStatusDisplay").Value = Left(Me.Fields("EligibilityStatus").Value, 1)
