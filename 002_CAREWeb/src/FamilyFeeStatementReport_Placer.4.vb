@@ -38,8 +38,8 @@ Partial Public Class FamilyFeeStatementReport_Placer
         ' The plan section shows only when a plan date exists and the start date is earlier than
         ' it. A plan date requires txtStartDate to parse.
         If Utilities.DefaultIfEmpty(txtPaymentPlanDate.Value, "").ToString() <> "" Then
-            Dim existingDueDate As Date = Date.Parse(txtStartDate.Value)
-            If existingDueDate.Date < Date.Parse(Utilities.DefaultIfEmpty(txtPaymentPlanDate.Value, Date.Now.Date)).Date Then
+            Dim startDate As Date = Date.Parse(txtStartDate.Value)
+            If startDate.Date < Date.Parse(Utilities.DefaultIfEmpty(txtPaymentPlanDate.Value, Date.Now.Date)).Date Then
                 PPLan.Visible = True
                 lblPPlan.Visible = True
                 lblPPVerbage.Visible = True
