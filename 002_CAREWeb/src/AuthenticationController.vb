@@ -172,7 +172,7 @@ Public Class AuthenticationController
                               Select New With {.roleName = n.Name})
             Dim CareUsers = (From n In db.Users
                              Select Username = n.Logon, pwd = n.Password)
-            Dim pwdord As String
+            Dim password As String
             For Each rl In groupRoles
                 Dim role As String = rl.roleName
                 If Not db.aspnetRoles.Any(Function(n) n.RoleName = role) Then
@@ -182,11 +182,11 @@ Public Class AuthenticationController
             For Each use In CareUsers
                 Dim userName As String = use.Username
                 If Not db.aspnetUsers.Any(Function(n) n.UserName = userName) Then
-                    pwdord = Utilities.StrDecode(use.pwd, 1, 1, True)
-                    If pwdord.Length = 0 Then
-                        pwdord = "password"
+                    password = Utilities.StrDecode(use.pwd, 1, 1, True)
+                    If password.Length = 0 Then
+                        password = "password"
                     End If
-                    Membership.CreateUser(userName, pwdord)
+                    Membership.CreateUser(userName, password)
                 End If
             Next
         End Using
