@@ -155,50 +155,50 @@ Partial Public Class MELRATIA9600ReportSpanish
         FFrpt.DataMember = "TableName"
         Me.subEligibility.Report = FFrpt
 
-        Dim sallies As New List(Of SqlClient.SqlParameter)
-        sallies.AddRange(Me.params)
+        Dim EmploymentSchoolParams As New List(Of SqlClient.SqlParameter)
+        EmploymentSchoolParams.AddRange(Me.params)
         ' Parent type 1 feeds the first-parent sub-report; the second call uses 0 for the second
         ' parent.
-        sallies.Add(New SqlClient.SqlParameter("@criParentTypeID", 1))
-        Dim Salliesds As DataSet = db.ExecuteProcedureReturnDataSet("srptMELRATIA9600_EmploymentSchool", sallies.ToArray)
+        EmploymentSchoolParams.Add(New SqlClient.SqlParameter("@criParentTypeID", 1))
+        Dim EmploymentSchoolds As DataSet = db.ExecuteProcedureReturnDataSet("srptMELRATIA9600_EmploymentSchool", EmploymentSchoolParams.ToArray)
 
         'Employment & School 1st Parent Subreport
-        If Salliesds.Tables(0).Rows.Count > 0 Then
+        If EmploymentSchoolds.Tables(0).Rows.Count > 0 Then
             Me.PrimaryParentEmploymentSchoolHeader.Visible = True
-            Dim Salliesrpt As New MELRATIA9600ReportSpanish_EmploymentSchool1
-            For Each p As SqlClient.SqlParameter In sallies
+            Dim EmploymentSchoolrpt As New MELRATIA9600ReportSpanish_EmploymentSchool1
+            For Each p As SqlClient.SqlParameter In EmploymentSchoolParams
                 ' Criteria and "_" options are copied as non-prompting parameters, and null values
                 ' become "", so the sub-report runs without asking the user.
-                Salliesrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
+                EmploymentSchoolrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
             Next
             For Each p As SqlClient.SqlParameter In addParams
-                Salliesrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
+                EmploymentSchoolrpt.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
             Next
-            Salliesrpt.DataSource = Salliesds
-            Salliesrpt.DataMember = "TableName"
-            Me.subEmploymentSchool1.Report = Salliesrpt
+            EmploymentSchoolrpt.DataSource = EmploymentSchoolds
+            EmploymentSchoolrpt.DataMember = "TableName"
+            Me.subEmploymentSchool1.Report = EmploymentSchoolrpt
         Else
             Me.PrimaryParentEmploymentSchoolHeader.Visible = False
         End If
 
-        Dim salliesParams As New List(Of SqlClient.SqlParameter)
-        salliesParams.AddRange(Me.params)
-        salliesParams.Add(New SqlClient.SqlParameter("@criParentTypeID", 0))
-        Dim Salliesds2 As DataSet = db.ExecuteProcedureReturnDataSet("srptMELRATIA9600_EmploymentSchool", salliesParams.ToArray)
+        Dim EmploymentSchoolParams2 As New List(Of SqlClient.SqlParameter)
+        EmploymentSchoolParams2.AddRange(Me.params)
+        EmploymentSchoolParams2.Add(New SqlClient.SqlParameter("@criParentTypeID", 0))
+        Dim EmploymentSchoolds2 As DataSet = db.ExecuteProcedureReturnDataSet("srptMELRATIA9600_EmploymentSchool", EmploymentSchoolParams2.ToArray)
 
         'Employment & School 2nd Parent Subreport
-        If Salliesds2.Tables(0).Rows.Count > 0 Then
+        If EmploymentSchoolds2.Tables(0).Rows.Count > 0 Then
             Me.SecondaryParentEmploymentSchoolHeader.Visible = True
-            Dim Salliesrpt2 As New MELRATIA9600ReportSpanish_EmploymentSchool2
-            For Each p As SqlClient.SqlParameter In salliesParams
-                Salliesrpt2.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
+            Dim EmploymentSchoolrpt2 As New MELRATIA9600ReportSpanish_EmploymentSchool2
+            For Each p As SqlClient.SqlParameter In EmploymentSchoolParams2
+                EmploymentSchoolrpt2.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
             Next
             For Each p As SqlClient.SqlParameter In addParams
-                Salliesrpt2.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
+                EmploymentSchoolrpt2.Parameters.Add(New GrapeCity.ActiveReports.SectionReportModel.Parameter With {.Key = p.ParameterName, .Type = p.SqlDbType, .Value = Utilities.DefaultIfEmpty(p.Value, ""), .PromptUser = False})
             Next
-            Salliesrpt2.DataSource = Salliesds2
-            Salliesrpt2.DataMember = "TableName"
-            Me.subEmploymentSchool2.Report = Salliesrpt2
+            EmploymentSchoolrpt2.DataSource = EmploymentSchoolds2
+            EmploymentSchoolrpt2.DataMember = "TableName"
+            Me.subEmploymentSchool2.Report = EmploymentSchoolrpt2
         Else
             Me.SecondaryParentEmploymentSchoolHeader.Visible = False
         End If
