@@ -50,13 +50,13 @@ Partial Public Class ProviderPaymentRequestReport_TALREVAN
         Dim aryProviderPhone As String() = Fields("ProviderPhone").Value.ToString.Trim.Split(New String() {"ex."}, StringSplitOptions.None)
         Dim aryAgencyPhone As String() = Fields("AgencyPhone").Value.ToString.Trim.Split(New String() {"ex."}, StringSplitOptions.None)
 
-        Dim providerStainerID As String = aryProviderPhone(0)
+        Dim providerPhone As String = aryProviderPhone(0)
         ' Stays Nothing when there is no "ex.", so nothing is appended. For example, "ex.12"
         ' becomes " Ext.12".
         Dim providerExtension As String = If(aryProviderPhone.Length > 1, " Ext." & aryProviderPhone(1), Nothing)
-        Dim agencyStainerID As String = aryAgencyPhone(0)
+        Dim agencyPhone As String = aryAgencyPhone(0)
         Dim agencyExtension As String = If(aryAgencyPhone.Length > 1, " Ext." & aryAgencyPhone(1), Nothing)
-        Fields("ProviderPhone").Value = Utilities.FormatField(providerStainerID, "PhoneNumber") & providerExtension
+        Fields("ProviderPhone").Value = Utilities.FormatField(providerPhone, "PhoneNumber") & providerExtension
         ' AgencyPhone is built from the department phone and extension fields, not from the split
         ' agency phone above.
         Fields("AgencyPhone").Value = Utilities.FormatField(Fields("AgencyDepartmentPhone").Value, "PhoneNumber") & If(String.IsNullOrEmpty(Convert.ToString(Fields("AgencyDepartmentExtension").Value)), Nothing, ", ext." & Fields("AgencyDepartmentExtension").Value)
