@@ -72,8 +72,8 @@ Partial Public Class ProviderPaymentRequestReport_TALREVAN
             ' by an earlier record.
             If data.Length > 1 Then
                 Dim imageStream As New MemoryStream(data)
-                Dim os As Image = Image.FromStream(imageStream)
-                Me.LogoImage.Image = os
+                Dim img As Image = Image.FromStream(imageStream)
+                Me.LogoImage.Image = img
             End If
         End If
     End Sub
