@@ -19,14 +19,14 @@ Public Class NineDataElementsReport_TALREVAN_EmploymentSchool2
     Private Sub NineDataElementsReport_TALREVAN_EmploymentSchool2_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
 
         'use report parameters to set sub report parameters
-        Dim axParameters As New List(Of SqlParameter)
+        Dim sqlParameters As New List(Of SqlParameter)
         For Each rptParam In Parameters
             ' Each report parameter goes to the procedure under its own name.
-            axParameters.Add(New SqlParameter(rptParam.Key, DefaultIfEmpty(FixDataType(rptParam.Value, rptParam.Type), DBNull.Value)))
+            sqlParameters.Add(New SqlParameter(rptParam.Key, DefaultIfEmpty(FixDataType(rptParam.Value, rptParam.Type), DBNull.Value)))
         Next
         ' Runs once in ReportStart, before any section renders, so the footer subreport already
         ' has its data. DataMember picks the "TableName" table from the returned DataSet.
-        subEmploymentSchoolHours.Report = New NineDataElementsReport_TALREVAN_EmploymentSchoolHours1 With {.DataSource = (New DatabaseUtilities).ExecuteProcedureReturnDataSet("srptNineDataElements_EmploymentSchoolHours", axParameters.ToArray()), .DataMember = "TableName"}
+        subEmploymentSchoolHours.Report = New NineDataElementsReport_TALREVAN_EmploymentSchoolHours1 With {.DataSource = (New DatabaseUtilities).ExecuteProcedureReturnDataSet("srptNineDataElements_EmploymentSchoolHours", sqlParameters.ToArray()), .DataMember = "TableName"}
 
     End Sub
 End Class
