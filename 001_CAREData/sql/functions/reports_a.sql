@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J091–J120: 1099 forms, accrual, ACF-700, ADA,
+-- CARE report procedures as PostgreSQL functions (1099 forms, accrual, ACF-700, ADA,
 -- admission agreement, setup listings, voucher summary, immunization, A/R, attendance, audit log, CalWORKs, caseload,
 -- cash receipts, CCB-18, CD-9400). Named and parametered as the report controllers and report classes call them.
 -- An ID criterion of 0 (or none) means every one. Some controllers send IDs as doubles (SqlDbType.BigInt goes through

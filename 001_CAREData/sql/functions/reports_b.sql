@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J121–J150: CD-9608, CDD-801, certificates, check
+-- CARE report procedures as PostgreSQL functions (CD-9608, CDD-801, certificates, check
 -- register, absences, child aging, CACFP, emergency contacts, compliance, CW-115, meal counts, demographic export,
 -- referrals, enrollment, evening/weekend schedules, family contact/correspondence/count, family fees).
 -- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one;
@@ -31,7 +31,7 @@ LANGUAGE sql STABLE AS $$
     WHERE d."ScheduleID" = sch ORDER BY d."ScheduleDetailID" LIMIT 1
 $$;
 
--- J126: the schedules of a division that overlap the dates, with their certificate status.
+-- The schedules of a division that overlap the dates, with their certificate status.
 CREATE OR REPLACE FUNCTION "srptCertificateStatus"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criCertificateStatusID" double precision DEFAULT NULL)
 RETURNS TABLE ("ChildName" text, "ProviderName" text, "ScheduleID" integer, "StartDate" timestamp, "StopDate" timestamp, "CertificateStatus" text)
@@ -49,7 +49,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY cs."CertificateStatus", c."LastName", c."FirstName", s."StartDate"
 $$;
 
--- J145: a family's notes dated in the range.
+-- A family's notes dated in the range.
 CREATE OR REPLACE FUNCTION "srptFamilyNotes"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("FamilyName" text, "FamilyID" integer, "NotesDate" timestamp, "EntryDate" timestamp, "EnteredBy" text,
@@ -69,7 +69,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."FamilyID", n."NotesDate"
 $$;
 
--- J140: the families whose enhanced referral (ST-101) is dated in the month.
+-- The families whose enhanced referral (ST-101) is dated in the month.
 CREATE OR REPLACE FUNCTION "srptEnhancedReferralListing"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("PrimaryLastName" text, "PrimaryFirstName" text, "CaseNumber" text)
 LANGUAGE sql STABLE AS $$
@@ -79,7 +79,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1, 2
 $$;
 
--- J138: the children scheduled in each classroom in the dates (agency-owned centers with AgencyOwnedCenter 1),
+-- The children scheduled in each classroom in the dates (agency-owned centers with AgencyOwnedCenter 1),
 -- with the classroom's count of children.
 CREATE OR REPLACE FUNCTION "srptMealCount"("criDivisionID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 1,
     "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -117,7 +117,7 @@ LANGUAGE sql IMMUTABLE AS $$
     SELECT coalesce(st, 2) = 2 OR (st = 1) = (term IS NOT NULL AND term <= coalesce(eff, now()))
 $$;
 
--- J129: the children who reach the age criChildAge between the dates.
+-- The children who reach the age criChildAge between the dates.
 CREATE OR REPLACE FUNCTION "srptChildAging"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
     "criProgramGroupID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0, "criChildAge" numeric DEFAULT NULL,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criFamilyTermStatus" double precision DEFAULT 2,
@@ -145,7 +145,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY c."BirthDate", c."LastName", c."FirstName"
 $$;
 
--- J128: each child's absences of a type in the dates: the number of absence days (clipped to the dates), for children
+-- Each child's absences of a type in the dates: the number of absence days (clipped to the dates), for children
 -- whose count is within AbsenceNumberStart–Stop. SortID 1 by child name, 2 by parent name, 3 by specialist.
 CREATE OR REPLACE FUNCTION "srptChildAbsence"("criDivisionID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT NULL,
     "criAbsenceTypeID" double precision DEFAULT 0, "criAbsenceNumberStart" double precision DEFAULT NULL,
@@ -182,7 +182,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x.srt, x."AbsenceType"
 $$;
 
--- J134: the absent scheduled days that belong to a run of at least criConsecutiveEnrolledDaysAbsentCount consecutive
+-- The absent scheduled days that belong to a run of at least criConsecutiveEnrolledDaysAbsentCount consecutive
 -- scheduled days without attendance, one row per day, with the day's absence type when one is recorded.
 CREATE OR REPLACE FUNCTION "srptConsecutiveAbsence"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
@@ -210,7 +210,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", c."LastName", c."FirstName", r.d
 $$;
 
--- J143: the evening/weekend schedule lines active on the effective date (all schedule lines with IncludeAllSchedules),
+-- The evening/weekend schedule lines active on the effective date (all schedule lines with IncludeAllSchedules),
 -- each with the week days of its schedule (tlnkScheduleDetailDay, 1 Sunday ... 7 Saturday).
 -- SortID 1 groups by provider, 2 by specialist, 3 by family.
 CREATE OR REPLACE FUNCTION "srptEveningWeekendSchedules"("criDivisionID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
@@ -252,7 +252,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 19, 17, f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", c."LastName", c."FirstName", c."ChildID", p."ProviderName", s."ScheduleID", s."StartDate"
 $$;
 
--- J132: the emergency contacts of the child (the first of the list that the form posts), with the family's phones,
+-- The emergency contacts of the child (the first of the list that the form posts), with the family's phones,
 -- the child's physician and the contact named as dentist.
 CREATE OR REPLACE FUNCTION "srptChildEmergencyContact"("criChildID" double precision DEFAULT NULL)
 RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "Address" text, "PrimaryParentLastName" text, "PrimaryParentFirstName" text,
@@ -291,7 +291,7 @@ RETURNS TABLE ("ChildName" text, "BirthDate" timestamp, "Address" text, "Primary
                "Gender" text, "City" text, "State" text, "ZipCode" text, "PrimaryParentMiddleName" text, "SecondaryParentMiddleName" text)
 LANGUAGE sql STABLE AS $$ SELECT * FROM "srptChildEmergencyContact"("criChildID") $$;
 
--- J133: compliance tasks (type 1 family, 2 schedule (the child's), 3 provider; 0 all) of a division. CompletedStatus 1 completed,
+-- Compliance tasks (type 1 family, 2 schedule (the child's), 3 provider; 0 all) of a division. CompletedStatus 1 completed,
 -- 2 not completed, 0 all. SortOption 1 by subject name, 2 by due date. ComplianceTypeID is the ID the layout prints beside
 -- the subject (the family's, the child's or the provider's).
 CREATE OR REPLACE FUNCTION "srptCompliance"("criDivisionID" double precision DEFAULT 0, "criCompletedStatus" double precision DEFAULT 0,
@@ -338,7 +338,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY t.ln, t.fn, t.sid, t.nm, t.subj, t.due, t.id, t.tyn, CASE WHEN "criSortOption" = 2 THEN to_char(t.due, 'YYYYMMDD') ELSE t.ln || ' ' || t.fn END, k."ComplianceTask"
 $$;
 
--- J135: the children scheduled in the dates (at agency-owned centers with AgencyOwnedCenter 1) for the consent form.
+-- The children scheduled in the dates (at agency-owned centers with AgencyOwnedCenter 1) for the consent form.
 CREATE OR REPLACE FUNCTION "srptEmergencyMedicalTreatment"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
     "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criAgencyOwnedCenter" double precision DEFAULT 0,
     "criScheduleDateFrom" timestamp DEFAULT NULL, "criScheduleDateTo" timestamp DEFAULT NULL)
@@ -373,7 +373,7 @@ LANGUAGE sql STABLE AS $$
            "Total", "Amount", "TransactionTypeID", "Description", "UserID", "Void" FROM "tarcARLedger" WHERE coalesce(arc, false)
 $$;
 
--- J150: family fee ledger history in the criteria (ReportFormat 1 without the family groups, as the report shows it).
+-- Family fee ledger history in the criteria (ReportFormat 1 without the family groups, as the report shows it).
 -- ExcludeCreditBalances leaves out families whose balance is below zero.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeHistory"("criBatchIDStart" double precision DEFAULT NULL, "criBatchIDStop" double precision DEFAULT NULL,
     "criServiceStart" timestamp DEFAULT NULL, "criServiceStop" timestamp DEFAULT NULL, "criInvoiceIDStart" double precision DEFAULT NULL,
@@ -415,7 +415,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."FamilyID", l."InvoiceDate", l."LedgerID"
 $$;
 
--- J147: each family's fee activity in the dates: an opening balance line, then each charge (fee), payment and
+-- Each family's fee activity in the dates: an opening balance line, then each charge (fee), payment and
 -- adjustment; Balance is the line's amount, which the report adds up to the amount due.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeActivityStatement"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL,
@@ -466,7 +466,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", x.d, x.ord
 $$;
 
--- J148: the family fee adjustments calculated for the user (tblFamilyFeeAdjustmentResult): the billed charge and the
+-- The family fee adjustments calculated for the user (tblFamilyFeeAdjustmentResult): the billed charge and the
 -- recalculated one, and the exceptions: months of the dates with no family fee billed for a scheduled child.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeAdjustmentSummary"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criChildID" double precision DEFAULT 0,
@@ -517,7 +517,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 4, 6, 5, 2, 3
 $$;
 
--- J149: family fee charges of a child that overlap another charge of the same child: among the billed ledger
+-- Family fee charges of a child that overlap another charge of the same child: among the billed ledger
 -- (DuplicateLocation "Billed", PreviouslyBilled 1) or the calculated fees not yet billed ("Entry", PreviouslyBilled 0); 2 both.
 CREATE OR REPLACE FUNCTION "srptFamilyFeeEntry_DuplicateSubmission"("criFamilyID" double precision DEFAULT 0, "criChildID" double precision DEFAULT 0,
     "criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -548,7 +548,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 5, 7, 6, 9, 8, 1
 $$;
 
--- J141: enrollment activity of the dates from the schedules: children enrolled on the first day (beginning),
+-- Enrollment activity of the dates from the schedules: children enrolled on the first day (beginning),
 -- starting in the dates (entries), stopping in the dates (lefts), and served (beginning + entries); by provider,
 -- or with criSubReport 1 (the report's program sub-report) by program.
 CREATE OR REPLACE FUNCTION "srptEnrollmentActivity"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -589,7 +589,7 @@ $$;
 CREATE OR REPLACE FUNCTION "rptbDistinctCount"(up bigint, down bigint) RETURNS bigint
 LANGUAGE sql IMMUTABLE AS $$ SELECT up + down - 1 $$;
 
--- J146: the children of the families in the criteria with their schedules' providers in the dates; the counts of
+-- The children of the families in the criteria with their schedules' providers in the dates; the counts of
 -- children, families and providers in all, by group (1 city, 2 zip code, 3 child age) and families by provider.
 -- SingleParent and ActiveFamily: 1 yes, 0 no, 2 either.
 CREATE OR REPLACE FUNCTION "srptFamilyCount"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -643,7 +643,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r.grp, 14, 13, r."PrimaryLastName", r."FamilyID", r."LastName", r."FirstName"
 $$;
 
--- J144: families referred (ST-101 date) in the dates: the days from referral to contact (the enhanced referral) and
+-- Families referred (ST-101 date) in the dates: the days from referral to contact (the enhanced referral) and
 -- from contact to intake (the authorization), what is pending, and the group's totals (GroupBy 1 specialist, 2 division,
 -- 0 none). ReportFormat 1 (summary) gives one row a group, 2 one row a family.
 CREATE OR REPLACE FUNCTION "srptFamilyContactStatus"("criFamilyID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0,
@@ -683,7 +683,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY t.grp, t.fname, t."FamilyID"
 $$;
 
--- J127: the checks (tblCheck) with the payment lines (tblAPLedger, or the archive with DataSource 2) that they pay,
+-- The checks (tblCheck) with the payment lines (tblAPLedger, or the archive with DataSource 2) that they pay,
 -- and the reconciled, not reconciled and voided totals of each check's bank account (its footer's). CheckType 0 checks, 1 direct deposits, 2 both;
 -- Void and Reconciled 1 yes, 0 no, 2 either.
 CREATE OR REPLACE FUNCTION "srptCheckRegister"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
@@ -760,7 +760,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1
 $$;
 
--- J139: the children with a schedule effective in the dates and their family's demographics, one line a child and provider.
+-- The children with a schedule effective in the dates and their family's demographics, one line a child and provider.
 CREATE OR REPLACE FUNCTION "srptDemographicDataExport"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criClassroomID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
     "criScheduleEffectiveDateFrom" timestamp DEFAULT NULL, "criScheduleEffectiveDateTo" timestamp DEFAULT NULL)
@@ -787,7 +787,7 @@ LANGUAGE sql STABLE AS $$
       AND ("criScheduleEffectiveDateFrom" IS NULL OR coalesce(s."StopDate", "criScheduleEffectiveDateFrom") >= "criScheduleEffectiveDateFrom")
 $$;
 
--- J121/J122: CD-9608 (children eleven or twelve years old at some time in the dates, in subsidized care whose schedules
+-- CD-9608 (children eleven or twelve years old at some time in the dates, in subsidized care whose schedules
 -- overlap the dates; ExceptionalNeeds 1 with a special need, 0 without, 2 all). ReportFormat 2/3: a letter a child to the family (Language 1 Spanish families only, 0 all),
 -- Copies times; 4: a mailing label a family; 1 (CD-9608B): the summary counts — section II: A served, B with the CD-9608
 -- on file, C transferred, D remaining in subsidized care; section III: those remaining by reason (A–I, the reason's
@@ -862,7 +862,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 8, 9
 $$;
 
--- J131: the template report's one row: the report asked for and the agency's heading.
+-- The template report's one row: the report asked for and the agency's heading.
 CREATE OR REPLACE FUNCTION "srptTemplate"("criReportID" double precision DEFAULT 0, "criReportName" text DEFAULT NULL)
 RETURNS TABLE ("ReportID" integer, "ReportName" text, "AgencyName" text, "Address" text, "Phone" text)
 LANGUAGE sql STABLE AS $$
@@ -870,7 +870,7 @@ LANGUAGE sql STABLE AS $$
     FROM "tblAgency" a ORDER BY a."AgencyID" LIMIT 1
 $$;
 
--- J136: the contracting data form of each child of the list (comma-separated IDs) with its family, its school-age
+-- The contracting data form of each child of the list (comma-separated IDs) with its family, its school-age
 -- data, the provider (criProviderID, else the child's latest schedule's) and the user; Blank 1 keeps only the headings.
 CREATE OR REPLACE FUNCTION "srptContractingData_CARENET"("criChildIDList" text DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criCalledFrom" double precision DEFAULT 1, "criBlank" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0)
@@ -911,7 +911,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY h."EffectiveDate" DESC LIMIT 1
 $$;
 
--- J124: CDD-801B for a family and month: the family's record (income and size in force, the fee billed in the month,
+-- CDD-801B for a family and month: the family's record (income and size in force, the fee billed in the month,
 -- its income by kind, its programs) under the agency's heading.
 CREATE OR REPLACE FUNCTION "srptCDD801B"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criUseHeader" boolean DEFAULT false)
@@ -985,7 +985,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY c."BirthDate", s."StartDate"
 $$;
 
--- J142: the enrollment and attendance register of a month: a row a child and classroom with the mark of each scheduled
+-- The enrollment and attendance register of a month: a row a child and classroom with the mark of each scheduled
 -- weekday in the calendar grid (week 1–6, Monday–Friday, the form's key: 1 present, A excused absence, U unexcused), the day of the
 -- month of each grid cell (Day1–Day42, Sunday first), and the days of enrollment, attendance, absence and best interest
 -- (excused absences) of the month and of the fiscal year before it.
@@ -1047,7 +1047,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r."Division", r."ProviderName", r."LastName"
 $$;
 
--- J123: CDD-801A, the month's child care population: one line a child served in the month by the program group's
+-- CDD-801A, the month's child care population: one line a child served in the month by the program group's
 -- programs (attendance or archive with DataSource 2 need not exist: a schedule in the month serves), with the
 -- family's size, income, its rank against the state median (percentile), and the care. ExcludePrivate leaves out
 -- families not certified.
@@ -1092,7 +1092,7 @@ LANGUAGE sql STABLE AS $$
                      WHERE upper(left(st."FoodProgramEligibilityStatus", 1)) IN ('F', 'R') OR h."WaiveFoodProgramEligibility"), 'B')
 $$;
 
--- J130: the CACFP claim of a month from the attendance (archive with DataSource 2) of children not excluded from the
+-- The CACFP claim of a month from the attendance (archive with DataSource 2) of children not excluded from the
 -- food program, with the holidays and the providers' non-operational days left out when asked: children enrolled and
 -- meals served (breakfast, lunch, supper, supplements) by category, days meals were served, average daily participation, sites.
 -- With criDetailReport 1, the lines behind them (the claim's items): section 6 each site (provider), 7 each child enrolled by
@@ -1186,7 +1186,7 @@ LANGUAGE sql STABLE AS $$
       AND (NOT coalesce(two, false) OR f."TwoParent")
 $$;
 
--- J137: CW-115 version 3 (July 2015): families and children by aid category, children by age and by care, and the
+-- CW-115 version 3 (July 2015): families and children by aid category, children by age and by care, and the
 -- expenditures by aid category and care; the stage transfers and waiting reasons are not in the data (0).
 CREATE OR REPLACE FUNCTION "srptCW115_201507"("criStart" timestamp DEFAULT NULL, "criStop" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
     "criDataSource" double precision DEFAULT 0, "criCurrentPeriodFrom" text DEFAULT NULL, "criCurrentPeriodTo" text DEFAULT NULL,
@@ -1519,7 +1519,7 @@ DO $$ DECLARE a record; BEGIN
     END LOOP;
 END $$;
 
--- J125: certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
+-- Certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
 -- (division, family, provider, child: 0 or none for all; a certificate's own schedules, tcertSchedule, with criCertificateID),
 -- with the child, the family (its print address), the provider as payee, the specialist, the agency heading and the
 -- certificate's signature and the family's fee in force (FamilyFees_FeeList). Each line ticks the week days of its
@@ -1619,7 +1619,7 @@ LANGUAGE sql STABLE AS $$
     WHERE d."FixedFee" AND ("criEffectiveDate" IS NULL OR x."StopDate" IS NULL OR x."StopDate" >= "criEffectiveDate")
 $$;
 
--- J125: the schedules a certificate prints: its own (tcertSchedule) with criCertificateID, else the schedules of the
+-- The schedules a certificate prints: its own (tcertSchedule) with criCertificateID, else the schedules of the
 -- division, family, child and provider criteria (0 or none for all); with the certificate's effective date, notes, creation
 -- date and signature (the captured image, base64 in tcertCertificateImage).
 CREATE OR REPLACE FUNCTION "rptbCertificateSchedules"(cert double precision, div double precision, fam double precision,

@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J151–J180: family fees, family listings, fiscal
+-- CARE report procedures as PostgreSQL functions (family fees, family listings, fiscal
 -- transfers, fixed payments, food program, security group rights, hourly rates). Named and parametered as the report
 -- controllers call them. An ID criterion of 0 (or none) means every one; DataSource 2 reads the archived ledger, 1 the
 -- current one. SqlDbType.BigInt criteria arrive as doubles (FixDataType's CDbl), so those are double precision.
@@ -282,7 +282,7 @@ LANGUAGE sql STABLE AS $$
     FROM d ORDER BY d."ParentName", d."ChildName", d."InvoiceID"
 $$;
 
--- The hourly child count layouts (J179; the option HourlyChildCountFormat picks one): for each weekday of the dates
+-- The hourly child count layouts (the option HourlyChildCountFormat picks one): for each weekday of the dates
 -- (DayDate: its name and date), each child scheduled that day (its schedule's days, tlnkScheduleDetailDay; TypeID 0,
 -- which the layouts read as children) in a classroom (agency-owned centers with ChildCareCenter 1), with a 1 in each
 -- half hour from 6:30 to 22:00 that its schedule covers and no value in the others (the layouts' subtotals count the
@@ -1210,7 +1210,7 @@ $$;
 
 -- The initial (snack sign-in) sheet: for each business week (Monday to Friday) of the dates, the children scheduled
 -- that week in each classroom, with its primary parent; the semester is Spring to June, else Fall. AgencyOwnedCenter 1 keeps
--- agency-owned centers, 0 the others, 2 all; SortChild 1 sorts by parent. (Reports J177 and J184 run it; the
+-- agency-owned centers, 0 the others, 2 all; SortChild 1 sorts by parent. (The
 -- initial sheet report sends its criteria as doubles.)
 CREATE OR REPLACE FUNCTION "srptInitialSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criAgencyOwnedCenter" double precision DEFAULT 2, "criClassroomID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -1235,7 +1235,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."ProviderName", x."ClassName", x."BusinessWeekStart", CASE WHEN "criSortChild" = 1 THEN x."ParentName" ELSE x."ChildName" END
 $$;
 
--- Family notices of action (J160). A notice (tlnkFamilyNOA) with its family's name and addresses (the mailing address
+-- Family notices of action. A notice (tlnkFamilyNOA) with its family's name and addresses (the mailing address
 -- where one is kept), the agency's (the first) appeal and hearing addresses, the notice's specialist, the family's
 -- eligibilities and need statuses in force on the effective date (flags by their names), the fee of the family's
 -- income record then (full/part time, by the fee schedule in force for its size and income) and its signature.
@@ -1359,7 +1359,7 @@ LANGUAGE sql STABLE AS $$
     WHERE n."FamilyNOAID" = "criNOAID"
 $$;
 
--- FENVARIO 8501 and 9500 fiscal/attendance reports (J166-J170). One row shape serves the four layouts: a line of days
+-- FENVARIO 8501 and 9500 fiscal/attendance reports. One row shape serves the four layouts: a line of days
 -- of enrollment, then the accounting entered for the fiscal year (Prior/Current as entered, Total their sum, and the
 -- subtotals that the form adds up). db.sh drops the functions before loading, so the type is made again here.
 DROP TYPE IF EXISTS "rptcFENVARIOFiscalRow" CASCADE;
@@ -1584,7 +1584,7 @@ BEGIN
 END
 $$;
 
--- FENVARIO 9500-AP for a month (J168): the payments of the current (1) or archived (2) ledger by service month (by
+-- FENVARIO 9500-AP for a month: the payments of the current (1) or archived (2) ledger by service month (by
 -- issue date with UseIssueDate) to families in Stage 2 or Stage 3 then (tblFamily's stage dates), in the month
 -- (Current) and earlier in its fiscal year (Prior): amounts and children paid; Stage 2 children transferred from
 -- Stage 1 (a Stage 1 date) or not; and the Stage 2 children whose Stage 2 stops in the report month and each of the
@@ -1646,7 +1646,7 @@ LANGUAGE sql STABLE AS $$
     GROUP BY a."County", a."AgencyName"
 $$;
 
--- The agencies' family fee statement layouts (J156, chosen by the option FamilyFeeStatement): each runs the standard
+-- The agencies' family fee statement layouts (chosen by the option FamilyFeeStatement): each runs the standard
 -- statement's lines with what its layout binds besides (the line's program, provider and child; the family's
 -- children, payments, adjustments and totals; the agency's addresses for the letterhead and footer; the texts saved
 -- for the statement, the agency's address for an unsaved remittance slip; the family's specialist and payment plan).
@@ -1774,7 +1774,7 @@ END
 $$;
 
 
--- The receipt in the FENRONOR layout (J152, option FamilyFeeReceiptFormat 2): the standard receipt's rows with the
+-- The receipt in the FENRONOR layout (option FamilyFeeReceiptFormat 2): the standard receipt's rows with the
 -- provider the payment was for (the entered receipt's, else the posted ledger line's) and its tax ID.
 CREATE OR REPLACE FUNCTION "srptFamilyFeePaymentReceipt_FENRONOR"("criFamilyID" integer DEFAULT NULL, "criReceiptID" integer DEFAULT NULL,
     "criDivisionID" integer DEFAULT NULL, "criTransactionStartDate" timestamp DEFAULT NULL, "criTransactionStopDate" timestamp DEFAULT NULL,
@@ -1792,7 +1792,7 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN "tblProvider" pv ON pv."ProviderID" = coalesce(cr."ProviderID", l."ProviderID")
 $$;
 
--- The other notice of action layouts (J160; the notice's type and the options FamilyNOAFormatZENROVEX /
+-- The other notice of action layouts (the notice's type and the options FamilyNOAFormatZENROVEX /
 -- FamilyNOAFormatDALLAFEN pick one): one row of the notice with its family (and family's columns), the notice's
 -- and the family's specialists, the agency's addresses (letterhead, hearings, legal aid), its children, the fields
 -- of the default layout and letter, and the form's own fields kept in its table (tlnkFamilyNOA_<form>, e.g.
@@ -2086,7 +2086,7 @@ RETURNS TABLE ("PrimaryNeedStatus" text, "SecondaryNeedStatus" text, "ChildNeedS
     WHERE n."FamilyNOAID" = "criNOAID" AND coalesce(x."StartDate", '-infinity') <= n."EffectiveDate" AND coalesce(x."StopDate", 'infinity') >= n."EffectiveDate"
 $$;
 
--- Bulk notices of action (J160, from the A/R aging or the recertification list): a notice for each family the list
+-- Bulk notices of action (from the A/R aging or the recertification list): a notice for each family the list
 -- gives, of the type, dates, texts, actions and distribution chosen (the effective date, when none is given, the
 -- family's certification stop plus NumberOfDays), with the documents asked for and the family's document language (Spanish
 -- where it is Spanish, as the single print reads it); the new notices, which the bulk report prints each in its layout. The names the code calls the old default layout by are both served.
@@ -2163,7 +2163,7 @@ BEGIN
 END
 $$;
 
--- J160: the family fee projection under a notice of action (options EnableNOAFamilyFeeProjection / EnableCDSSNOAFamilyFeeProjection):
+-- The family fee projection under a notice of action (options EnableNOAFamilyFeeProjection / EnableCDSSNOAFamilyFeeProjection):
 -- the twelve months from the first of the notice's effective month, a row of month names and a row of the family's projected fee
 -- in each month (tblFamilyFeeProjectionResult, by the month its period starts).
 CREATE OR REPLACE FUNCTION "srptFamilyNOA_FamilyFeeProjection"("criNOAID" integer DEFAULT 0)

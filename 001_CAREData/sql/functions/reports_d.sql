@@ -1,4 +1,4 @@
--- CARE report procedures as PostgreSQL functions (report jobs J181–J212: LIC-9040, monthly
+-- CARE report procedures as PostgreSQL functions (LIC-9040, monthly
 -- attendance billing, outstanding invoices, payment export log / GEARS / summary / validation, personal rights,
 -- provider count, enrollment count, listing by program, log notes, non-operational days, direct deposit).
 -- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one; IDs are
@@ -1848,7 +1848,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 2, 1, 4, 3, 6, 5
 $$;
 
--- J209, provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
+-- Provider notices of action: a certificate's schedules (tcertSchedule) as of its effective date, one row each,
 -- with the child, the family (primary and secondary parents), the provider, the first program, the specialist, the
 -- agency (first agency) and its logo, the certificate's dates and notes, and the weekly hours, regular and vacation.
 -- With no certificate (0), the schedules in force on eff of the division, family, child and provider (0 for all).
@@ -2121,7 +2121,7 @@ LANGUAGE sql STABLE AS $$
     FROM "srptCertificate_Default"("criCertificateID") x LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
 $$;
 
--- J209, the certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
+-- The certificate layouts' sources: each of a certificate's schedules (rptdNOA) with its family, provider, schedule,
 -- provider type, the first agency, the specialist, the income record and family fee (the fee schedule of the family's size
 -- and income) on the effective date, the first fee, the certificate's signature and the first line (regular, else vacation).
 DROP FUNCTION IF EXISTS "rptdCertificateBase"(double precision);
@@ -2147,7 +2147,7 @@ LANGUAGE sql STABLE AS $$
                        ORDER BY x."EffectiveDate" DESC, x."FamilyIncome" DESC LIMIT 1) fee ON true
 $$;
 
--- J209, a certificate's heading: each schedule with its family fee (the fee schedule of the family's size and income) (the certificate's schedules, rptdNOA).
+-- A certificate's heading: each schedule with its family fee (the fee schedule of the family's size and income) (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_Default_Dratarex"("criCertificateID" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyName" text, "Address1" text, "AgencyCSZ" text, "SpecialistName" text, "ProgramName" text, "ProviderID" integer,
                "ProviderPayeeName" text, "Memo" text, "ProviderType" text, "ProviderTypeID" integer, "ProviderPayeeLabel" text, "AboveRMR"
@@ -2170,7 +2170,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
 $$;
 
--- J209, a family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
+-- A family certificate: each schedule's regular and vacation days side by side, a row a day (the certificate's schedules, rptdNOA).
 -- Rows in the order of the layouts' groups (ReportFormat 2 a child's certificate, else all children of the family).
 DROP FUNCTION IF EXISTS "srptCertificate_Family_Dratarex"(double precision, double precision, double precision, double precision, timestamp, double precision,
     double precision, double precision, double precision, double precision, double precision);
@@ -2239,7 +2239,7 @@ DO $$ BEGIN
     END IF;
 END $$;
 
--- J209, a certificate: each schedule with its first regular and vacation lines and their weekdays (the certificate's schedules, rptdNOA).
+-- A certificate: each schedule with its first regular and vacation lines and their weekdays (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_Default_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
 RETURNS SETOF "rptdCertificateLayout6"
 LANGUAGE sql STABLE AS $$
@@ -2272,11 +2272,11 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
 $$;
 
--- J209, the family certificate of the same layout: the same rows.
+-- The family certificate of the same layout: the same rows.
 CREATE OR REPLACE FUNCTION "srptCertificate_Family_obvoToRenroRio"("criCertificateID" double precision DEFAULT 0)
 RETURNS SETOF "rptdCertificateLayout6" LANGUAGE sql STABLE AS $$ SELECT * FROM "srptCertificate_Default_obvoToRenroRio"("criCertificateID") $$;
 
--- J209, the child care service agreement: each schedule's first line, its weekdays, meals and fees (the certificate's schedules, rptdNOA).
+-- The child care service agreement: each schedule's first line, its weekdays, meals and fees (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptChildCareServiceAgreement"("criCertificateID" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyName" text, "ProviderName" text, "ProviderAddress" text, "ProviderPhone" text, "ParentName" text, "FamilyID" integer,
                "ParentAddress" text, "ParentCity" text, "ParentState" text, "ParentZipCode" text, "ChildName" text, "ChildID" integer,
@@ -2303,7 +2303,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID"
 $$;
 
--- J209, a certificate a row a regular day (time in and out, hours) with the certificate text (the certificate's schedules, rptdNOA).
+-- A certificate a row a regular day (time in and out, hours) with the certificate text (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_ELRATIA"("criCertificateID" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyCSZ" text, "Phone" text, "ProviderName" text, "ProviderMailCSZ" text, "ProviderID" integer, "PayeeName" text,
                "ProviderPhone" text, "ProviderMainCSZ" text, "ProviderType" text, "FamilyID" integer, "ChildID" integer, "BirthDate"
@@ -2331,7 +2331,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
 $$;
 
--- J209, a certificate a row a day (regular and vacation times) with the rates by rate type, the agency's and the market's (a) (the certificate's schedules, rptdNOA).
+-- A certificate a row a day (regular and vacation times) with the rates by rate type, the agency's and the market's (a) (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_WellaTec"("criCertificateID" double precision DEFAULT 0)
 RETURNS TABLE ("CertificateID" integer, "StartDate" timestamp, "StopDate" timestamp, "AgencyName" text, "DayOfWeek" text, "VacTime" text,
                "RegTime" text, "ProviderID" integer, "LicenseNo" text, "ProviderAPID" text, "ProviderPayeeName" text, "SpecialistName" text,
@@ -2378,7 +2378,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (b.n)."ProviderName", (b.n)."ChildName", (b.n)."ScheduleID", i
 $$;
 
--- J209, a certificate: each schedule's first line, its hours a weekday, rate and provider kind (the certificate's schedules, rptdNOA).
+-- A certificate: each schedule's first line, its hours a weekday, rate and provider kind (the certificate's schedules, rptdNOA).
 CREATE OR REPLACE FUNCTION "srptCertificate_ZenvoTra"("criCertificateID" double precision DEFAULT 0)
 RETURNS TABLE ("ProgramCostCenter" text, "CareTime" text, "RateType" text, "SunHrs" numeric, "SatHrs" numeric, "FriHrs" numeric, "ThursHrs"
                numeric, "WedHrs" numeric, "TuesHrs" numeric, "MonHrs" numeric, "Amount" numeric, "nonschool" boolean, "StartDate" timestamp,

@@ -1,9 +1,9 @@
--- CARE report procedures as PostgreSQL functions (report jobs J213–J243: voided payments, waived fees, rate books,
+-- CARE report procedures as PostgreSQL functions (voided payments, waived fees, rate books,
 -- regional market rates, school districts, security objects, restricted rights, SMS log, waived delinquent fees).
 -- Named and parametered as the report controllers call them. An ID criterion of 0 (or none) means every one;
 -- IDs are double precision since controllers send them as Int, BigInt (a double) or Decimal.
 
--- J237: the voided provider payments of a division whose ledger date falls in the dates.
+-- The voided provider payments of a division whose ledger date falls in the dates.
 CREATE OR REPLACE FUNCTION "srptVoidedPayment"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("BatchID" integer, "VoucherID" integer, "ChildID" integer, "ProviderID" integer, "Total" numeric, "UserID" integer,
@@ -20,7 +20,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."BatchID", l."VoucherID", l."LedgerID"
 $$;
 
--- J242: the children of families whose fee is waived on the fee history in force in the dates, with their schedules.
+-- The children of families whose fee is waived on the fee history in force in the dates, with their schedules.
 CREATE OR REPLACE FUNCTION "srptWaivedFee"("criDivisionID" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("EffectiveDate" timestamp, "ProgramCode" text, "StartTime" timestamp, "StopTime" timestamp, "WeeklyHours" numeric, "PaymentType" text,
@@ -54,7 +54,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", 26, 25, c."LastName", c."FirstName", 22, 16, s."StartDate"
 $$;
 
--- J219: the rates of the rate books (one, or all) in force in the dates.
+-- The rates of the rate books (one, or all) in force in the dates.
 CREATE OR REPLACE FUNCTION "srptSetupRateBook"("criStopDate" timestamp DEFAULT NULL, "criStartDate" timestamp DEFAULT NULL, "criRateBookID" double precision DEFAULT 0)
 RETURNS TABLE ("StartAge" numeric, "StopAge" numeric, "FullTimeRate" numeric, "PartTimeRate" numeric, "RateBookName" text, "RateBookID" integer,
                "EffectiveDate" timestamp, "Description" text, "RateBookDetailID" integer, "PaymentType" text, "RateType" text, "SiblingDiscount" smallint,
@@ -73,7 +73,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY b."RateBookName", dd."RateBookDetailDescription", r."EffectiveDate", 11, r."StartAge"
 $$;
 
--- J221: the regional market rates of a description in force on the date (the latest effective date not after it).
+-- The regional market rates of a description in force on the date (the latest effective date not after it).
 CREATE OR REPLACE FUNCTION "slkpRegionalMarketRate"("criEffectiveDate" timestamp DEFAULT NULL, "criRMRDescriptionID" double precision DEFAULT NULL,
     "criProviderTypeID" double precision DEFAULT 0, "criAgeBracketID" double precision DEFAULT 0, "criCareTimeID" double precision DEFAULT 0,
     "criRateTypeID" double precision DEFAULT 0)
@@ -95,7 +95,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY pt."ProviderType", ab."MinAge", ct."CareTime", rt."RateType"
 $$;
 
--- J226: the schools of a school district (0 = every district).
+-- The schools of a school district (0 = every district).
 CREATE OR REPLACE FUNCTION "srptSchoolDistrict_CARENet"("criSchoolDistrictID" double precision DEFAULT 0)
 RETURNS TABLE ("SchoolName" text, "SchoolDistrictID" integer, "SchoolDistrict" text)
 LANGUAGE sql STABLE AS $$
@@ -105,7 +105,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY d."SchoolDistrict", s."SchoolName"
 $$;
 
--- J227: each group's rights on one security object beside its rights on another.
+-- Each group's rights on one security object beside its rights on another.
 CREATE OR REPLACE FUNCTION "srptSecurityObjectComparison"("criObjectID" double precision DEFAULT 0, "criComparisonObjectID" double precision DEFAULT 0)
 RETURNS TABLE ("GroupName" text, "ObjectName" text, "ComparisonObjectName" text, "CanView" boolean, "CanAdd" boolean, "CanEdit" boolean, "CanDelete" boolean,
                "ComparisonObjectCanView" boolean, "ComparisonObjectCanAdd" boolean, "ComparisonObjectCanEdit" boolean, "ComparisonObjectCanDelete" boolean)
@@ -120,7 +120,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY g."GroupName"
 $$;
 
--- J223: the users' rights restricted to single families (SearchID 1) and providers (2); 0 = both.
+-- The users' rights restricted to single families (SearchID 1) and providers (2); 0 = both.
 CREATE OR REPLACE FUNCTION "srptRestrictedSecurityObject"("criSearchID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criFamilyID" double precision DEFAULT 0, "criUserID" double precision DEFAULT 0, "criGroupID" double precision DEFAULT 0)
 RETURNS TABLE ("UserName" text, "CanView" boolean, "CanAdd" boolean, "CanEdit" boolean, "CanDelete" boolean, "GroupName" text, "Description" text,
@@ -141,7 +141,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY u."LastName", u."FirstName", r."Description", r."Name"
 $$;
 
--- J229: the text messages sent in the dates (by a user, of a status), with the count each user sent.
+-- The text messages sent in the dates (by a user, of a status), with the count each user sent.
 CREATE OR REPLACE FUNCTION "srptSMSUtilityException"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criUserID" double precision DEFAULT 0, "criStatusID" double precision DEFAULT 0)
 RETURNS TABLE ("ID" text, "Name" text, "Number" text, "Message" text, "Date" timestamp, "UserName" text, "TotalSent" bigint)
@@ -157,7 +157,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."DateSend", l."MessageID"
 $$;
 
--- J218: the schedules of a division whose child reaches the top age of its rate book rate within the days' notice.
+-- The schedules of a division whose child reaches the top age of its rate book rate within the days' notice.
 CREATE OR REPLACE FUNCTION "srptRateBookAging"("criDivisionID" double precision DEFAULT 0, "criDays" double precision DEFAULT 0)
 RETURNS TABLE ("ScheduleID" integer, "ChildID" integer, "StartDate" timestamp, "StopDate" timestamp, "ChildAge" numeric, "MaxAge" numeric,
                "ProviderID" integer, "ProviderName" text, "FirstName" text, "LastName" text)
@@ -176,7 +176,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", c."LastName", c."FirstName"
 $$;
 
--- J214: the delinquent fees waived (or not) for provider payments in the dates.
+-- The delinquent fees waived (or not) for provider payments in the dates.
 CREATE OR REPLACE FUNCTION "srptProviderPaymentWaivedDelinquentFee"("criDivisionID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0,
     "criChildID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criWaivedDelinquentFee" double precision DEFAULT NULL)
@@ -200,7 +200,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 10, p."ProviderName", c."LastName", c."FirstName", w."StartDate"
 $$;
 
--- J236: a provider's Trustline letter lines, shared by the three Trustline reports. ProviderInactive 1 keeps the denied
+-- A provider's Trustline letter lines, shared by the three Trustline reports. ProviderInactive 1 keeps the denied
 -- providers, 2 only those, else only the others.
 CREATE OR REPLACE FUNCTION "rpteTrustline"(inactive double precision)
 RETURNS TABLE ("AgencyName" text, "SpecialistName" text, "TaxID" text, "LastName" text, "StreetAddress" text, "MailCity" text,
@@ -213,7 +213,7 @@ LANGUAGE sql STABLE AS $$
     WHERE CASE coalesce(inactive, 0) WHEN 1 THEN true WHEN 2 THEN p."Denied" ELSE NOT p."Denied" END
 $$;
 
--- J236: Trustline packets past due by the days on the date and not returned (format 1, receipt), or returned by it (2, reply).
+-- Trustline packets past due by the days on the date and not returned (format 1, receipt), or returned by it (2, reply).
 CREATE OR REPLACE FUNCTION "spTrustlineReceiptReports"("criEffectiveDate" timestamp DEFAULT NULL, "criPastDueDays" double precision DEFAULT 0,
     "criReportFormatID" double precision DEFAULT 1, "criProviderInactive" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyName" text, "SpecialistName" text, "TrustlinePacketDueDate" timestamp, "TrustlineReturnedDate" timestamp, "TaxID" text,
@@ -229,7 +229,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY t."ProviderName"
 $$;
 
--- J236: Trustline applications reopened (format 1) or returned for correction (2) in the dates.
+-- Trustline applications reopened (format 1) or returned for correction (2) in the dates.
 CREATE OR REPLACE FUNCTION "spTrustlineReopenedReturned"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criReportFormatID" double precision DEFAULT 1, "criProviderInactive" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyName" text, "SpecialistName" text, "TrustlinePacketDueDate" timestamp, "TaxID" text, "LastName" text, "StreetAddress" text,
@@ -244,7 +244,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r."ProviderName"
 $$;
 
--- J236: Trustline results dated in the dates (of one result, or all).
+-- Trustline results dated in the dates (of one result, or all).
 CREATE OR REPLACE FUNCTION "spTrustlineResultsStatus"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criResultID" double precision DEFAULT NULL, "criProviderInactive" double precision DEFAULT 0)
 RETURNS TABLE ("AgencyName" text, "SpecialistName" text, "ResultsDescription" text, "TrustlineResultsDate" timestamp, "TaxID" text, "LastName" text,
@@ -258,7 +258,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY t."ProviderName"
 $$;
 
--- J238: the provider payments of a division exported in the dates, a line a child and month.
+-- The provider payments of a division exported in the dates, a line a child and month.
 CREATE OR REPLACE FUNCTION "srptVoucherExportFileSummary"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criDivisionID" double precision DEFAULT 0)
 RETURNS TABLE ("CaseNumber" text, "ProviderID" integer, "ProviderName" text, "ChildID" integer, "ChildName" text, "Total" numeric,
@@ -276,7 +276,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", c."LastName", c."FirstName", date_trunc('month', l."StartDate")
 $$;
 
--- J238 (VoucherExportFormat Norrodex): the vouchers exported in the dates, every division, a line a voucher and program:
+-- With VoucherExportFormat Norrodex: the vouchers exported in the dates, every division, a line a voucher and program:
 -- the provider's AP account, the amount, the program's GL number and cost center, the control number as reference and
 -- the payee as header text. The posting keys are held by no table: they stay empty.
 CREATE OR REPLACE FUNCTION "srptVoucherExportFileSummary_Norrodex"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
@@ -294,7 +294,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."VoucherID", g."GLNumber"
 $$;
 
--- J243: each child of a division (and program) scheduled in the month, with the payments projected from the schedule's
+-- Each child of a division (and program) scheduled in the month, with the payments projected from the schedule's
 -- rate (the full-time rate a month) and those paid for the month, by ledger date.
 CREATE OR REPLACE FUNCTION "srptAccrual"("criDivisionID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
@@ -321,7 +321,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY pg."ProgramName", sp."LastName", c."LastName", c."FirstName"
 $$;
 
--- J240: the row of the voucher history reports (a type: the six groupings return the same columns).
+-- The row of the voucher history reports (a type: the six groupings return the same columns).
 CREATE OR REPLACE VIEW "rpteVoucherHistoryRow" AS
 SELECT NULL::text AS "ProgramName",
        NULL::timestamp AS "LedgerDate",
@@ -388,7 +388,7 @@ SELECT NULL::text AS "ProgramName",
        NULL::text AS "Cri_ProviderAPID"
 LIMIT 0;
 
--- J240: the provider payments (current or archived) of the fiscal year, up to the report date, within the criteria, with
+-- The provider payments (current or archived) of the fiscal year, up to the report date, within the criteria, with
 -- the counts of the children, providers and families that the report holds (ChildTotal, ProviderTotal, FamilyTotal); the
 -- report date, where none is given, is today's.
 CREATE OR REPLACE FUNCTION "rpteVoucherHistory"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
@@ -458,7 +458,7 @@ LANGUAGE sql STABLE AS $$
     FROM h r
 $$;
 
--- J240: the voucher history by provider.
+-- The voucher history by provider.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProvider"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -475,7 +475,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProviderName", "ProviderID", "VoucherID", "ProgramName", "ProgramID", "ChildName", "StartDate"
 $$;
 
--- J240: the voucher history by family.
+-- The voucher history by family.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByFamily"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -492,7 +492,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "BatchID", "VoucherID", "ChildName", "StartDate"
 $$;
 
--- J240: the voucher history by program.
+-- The voucher history by program.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByProgram"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -509,7 +509,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ProgramName", "ProgramID", "BatchID", "VoucherID", "ProviderName", "ChildName", "StartDate"
 $$;
 
--- J240: the voucher history by payee.
+-- The voucher history by payee.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByPayee"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -526,7 +526,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "Payee", "VoucherID", "ProgramName", "ProgramID", "ProviderID", "ChildName", "StartDate"
 $$;
 
--- J240: the voucher history by child and month.
+-- The voucher history by child and month.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByChildMonth"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -543,7 +543,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "PrimaryLastName", "PrimaryFirstName", "FamilyID", "ChildName", "ChildID", "ServiceYear", "ServiceMonth", "VoucherID", "StartDate"
 $$;
 
--- J240: the voucher history by control number.
+-- The voucher history by control number.
 CREATE OR REPLACE FUNCTION "srptVoucherHistoryByControlNumber"("criReportDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "dteProjectionStart" timestamp DEFAULT NULL, "dteProjectionStop" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criProviderAPID" text DEFAULT NULL, "criProgramGroupID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -560,7 +560,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "rpteVoucherHistory"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11, $12, $13, $14, $15, $16, $17, $18, $19, $20, $21, $22, $23, $24, $25, $26, $27, $28, $29, $30, $31, $32, $33) ORDER BY "ControlNumber", "BatchID", "VoucherID", "ChildName"
 $$;
 
--- J220: the schedule lines of a division in force on the date whose rate type is one of those checked (rate types 1
+-- The schedule lines of a division in force on the date whose rate type is one of those checked (rate types 1
 -- hourly, 2 daily, 3 weekly, 4 monthly), grouped by provider (sort 1), specialist (2) or family (else).
 CREATE OR REPLACE FUNCTION "srptRateTypeException"("criDivisionID" double precision DEFAULT 0, "criEffectiveDate" timestamp DEFAULT NULL,
     "criSpecialistID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0, "criSortID" double precision DEFAULT 1,
@@ -595,7 +595,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x.gname, x.gid, x."PrimaryLastName", x."PrimaryFirstName", x."FamilyID", x."LastName", x."FirstName", x."ChildID", x."ProviderName", x."ScheduleID", x."StartDate"
 $$;
 
--- J224: the schedule lines of a division in force on the date whose rate is above the regional market rate (times its
+-- The schedule lines of a division in force on the date whose rate is above the regional market rate (times its
 -- multiplier) as the schedule screen checks it ("Schedule_ValidateRMR"); comparison 1 keeps only the lines that have a
 -- market rate to compare with, else the lines with none are listed too.
 CREATE OR REPLACE FUNCTION "srptRMRException"("criDivisionID" double precision DEFAULT 0, "criSpecialistID" double precision DEFAULT 0,
@@ -625,7 +625,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY f."PrimaryLastName", f."PrimaryFirstName", f."FamilyID", c."LastName", c."ChildID", p."ProviderName", p."ProviderID", c."FirstName"
 $$;
 
--- J213: the provider payments (current, or archived for data source 2) of a division for the statistical export, one
+-- The provider payments (current, or archived for data source 2) of a division for the statistical export, one
 -- comma-separated line each after a header line (the export joins a row's columns as they come): the provider, its
 -- type and ZIP code, the child's age at the service start, the program, the service month, the units and the amount,
 -- and, with IncludeFamilyFee, the family fees charged for the child in that month.
@@ -669,7 +669,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY n, k
 $$;
 
--- J217: the families ranked (priority list) on an income history effective in the dates, with their children and the
+-- The families ranked (priority list) on an income history effective in the dates, with their children and the
 -- provider and classroom of their schedules, filtered on income (up to), family size, child age in years and rank.
 CREATE OR REPLACE FUNCTION "srptRankDataExport"("criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criChildID" double precision DEFAULT 0, "criFamilyID" double precision DEFAULT 0, "criProgramID" double precision DEFAULT 0,
@@ -704,7 +704,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY h."Rank", f."PrimaryLastName", f."PrimaryFirstName", c."LastName", c."FirstName"
 $$;
 
--- J225: the row of the roster reports (a type: the roster procedures return the same columns).
+-- The row of the roster reports (a type: the roster procedures return the same columns).
 CREATE OR REPLACE VIEW "rpteRosterRow" AS
 SELECT NULL::text AS "ChildName",
        NULL::timestamp AS "BirthDate",
@@ -754,7 +754,7 @@ SELECT NULL::text AS "ChildName",
        NULL::text AS "PrimaryParentName"
 LIMIT 0;
 
--- J225: the children scheduled at the providers (agency-owned centers: 1, the others: 2, else all) in the dates, with their
+-- The children scheduled at the providers (agency-owned centers: 1, the others: 2, else all) in the dates, with their
 -- family's addresses and phones, the week the dates begin, and the number of the child within its provider; sorted by
 -- child name (1) or birth date (else). A grade level (0 = every one) narrows the children.
 CREATE OR REPLACE FUNCTION "srptRoster"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
@@ -788,7 +788,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY p."ProviderName", p."ProviderID", cl."ClassName", cl."ClassroomID", CASE WHEN "criSortChild" = 1 THEN c."LastName" || ', ' || c."FirstName" END, c."BirthDate", c."ChildID"
 $$;
 
--- J225: the roster of the MimeNo layout (the same children).
+-- The roster of the MimeNo layout (the same children).
 CREATE OR REPLACE FUNCTION "srptRoster_MimeNo"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
@@ -798,7 +798,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10)
 $$;
 
--- J225: the roster of the FENRONOR layouts (the same children).
+-- The roster of the FENRONOR layouts (the same children).
 CREATE OR REPLACE FUNCTION "srptRoster_FENRONOR"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
@@ -808,7 +808,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10)
 $$;
 
--- J225: the roster by grade level (the same children).
+-- The roster by grade level (the same children).
 CREATE OR REPLACE FUNCTION "srptRoster_FENRONOR_GradeLevel"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criAgencyOwnedCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criSortChild" double precision DEFAULT 1, "criReportFormat" double precision DEFAULT 0, "criProgramGroupID" double precision DEFAULT 0,
@@ -818,7 +818,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptRoster"($1, $2, $3, $4, $5, $6, $7, $8, $9, $10, $11)
 $$;
 
--- J233: whether a status passes the status list (comma-separated IDs, none = all) and the red-flag choice (0 leaves the
+-- Whether a status passes the status list (comma-separated IDs, none = all) and the red-flag choice (0 leaves the
 -- red-flag statuses out, 1 keeps only them, else all).
 CREATE OR REPLACE FUNCTION "rpteStatusPasses"(id integer, redflag boolean, ids text, flags double precision)
 RETURNS boolean
@@ -827,7 +827,7 @@ LANGUAGE sql IMMUTABLE AS $$
        AND CASE flags WHEN 0 THEN NOT coalesce(redflag, false) WHEN 1 THEN coalesce(redflag, false) ELSE true END
 $$;
 
--- J233: the family statuses (with memo) in force in the dates, grouped by specialist (SortBySpecialist) or status; sorted by
+-- The family statuses (with memo) in force in the dates, grouped by specialist (SortBySpecialist) or status; sorted by
 -- family name (SortBy 1) or status start date.
 CREATE OR REPLACE FUNCTION "srptFamilyStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
@@ -850,7 +850,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 7, 8, 9, CASE WHEN "criSortBy" = 1 THEN f."PrimaryLastName" || ', ' || f."PrimaryFirstName" END, fs."StatusStartDate"
 $$;
 
--- J233: the child statuses in force in the dates, as the family ones.
+-- The child statuses in force in the dates, as the family ones.
 CREATE OR REPLACE FUNCTION "srptChildStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criDivisionID" double precision DEFAULT 0,
     "criSpecialistID" text DEFAULT NULL, "criSortBySpecialist" boolean DEFAULT false, "criChildID" double precision DEFAULT 0,
@@ -873,7 +873,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 7, 9, 10, 6, CASE WHEN "criSortBy" = 1 THEN c."LastName" || ', ' || c."FirstName" END, cs."StatusStartDate"
 $$;
 
--- J233: the provider statuses in force in the dates, grouped by status.
+-- The provider statuses in force in the dates, grouped by status.
 CREATE OR REPLACE FUNCTION "srptProviderStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL, "criProviderID" double precision DEFAULT 0,
     "criSortBy" double precision DEFAULT 1)
@@ -891,7 +891,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 8, 7, 6, CASE WHEN "criSortBy" = 1 THEN p."ProviderName" END, ps."StatusStartDate"
 $$;
 
--- J233: the children with a child status in force in the dates and their schedules in the dates (the roster by status),
+-- The children with a child status in force in the dates and their schedules in the dates (the roster by status),
 -- with the family's fee and the schedule's rates and hours; a
 -- schedule on a full-fee rate is a private family's (1).
 CREATE OR REPLACE FUNCTION "srptRosterByStatus"("criStatusID" text DEFAULT NULL, "criRedFlagEntries" double precision DEFAULT 2,
@@ -928,14 +928,14 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 19, 18, 21, 20, 22, 24, 23, 7, 5
 $$;
 
--- J215: a yes/no criterion (1 yes, 0 no, else either) on a flag.
+-- A yes/no criterion (1 yes, 0 no, else either) on a flag.
 CREATE OR REPLACE FUNCTION "rpteYesNo"(flag boolean, choice double precision)
 RETURNS boolean
 LANGUAGE sql IMMUTABLE AS $$
     SELECT coalesce(choice, 2) NOT IN (0, 1) OR coalesce(flag, false) = (choice = 1)
 $$;
 
--- J215: the providers within the criteria (the report, or its mailing labels), at their main address (UseMainAddress 1)
+-- The providers within the criteria (the report, or its mailing labels), at their main address (UseMainAddress 1)
 -- or mailing address, with their latest status, sorted by name (1), ZIP code (2) or ID (else).
 CREATE OR REPLACE FUNCTION "srptProvider"("criProviderID" double precision DEFAULT 0, "criProviderNameStart" text DEFAULT NULL,
     "criProviderNameStop" text DEFAULT NULL, "criProviderStatusID" text DEFAULT NULL, "criProviderStatusStartDate" timestamp DEFAULT NULL,
@@ -1025,7 +1025,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 33, p."ProviderName"
 $$;
 
--- J216: a provider's request for documentation, with the agency's letterhead (shared by the request and the letter).
+-- A provider's request for documentation, with the agency's letterhead (shared by the request and the letter).
 CREATE OR REPLACE FUNCTION "rpteProviderRequest"(id double precision)
 RETURNS TABLE (r "tlnkProviderRequestDocumentation", p "tblProvider", a "tblAgency", "ProviderType" text, "SpecialistName" text, "Template" text)
 LANGUAGE sql STABLE AS $$
@@ -1038,7 +1038,7 @@ LANGUAGE sql STABLE AS $$
     WHERE r."ProviderRequestDocumentationID" = id
 $$;
 
--- J216: the documents a request asks the provider for, a line each.
+-- The documents a request asks the provider for, a line each.
 CREATE OR REPLACE FUNCTION "srptProviderRequestForDocumentation_Provider"("criProviderRequestDocumentationID" double precision DEFAULT 0)
 RETURNS TABLE ("ProviderRequiredDocument" text, "EffectiveDate" timestamp, "ProviderName" text, "ProviderID" integer, "ProviderType" text, "Notes" text,
                "AgencyName" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text, "ProviderState" text, "ProviderZipCode" text,
@@ -1053,7 +1053,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY d."ProviderRequiredDocument"
 $$;
 
--- J216: the letter of a request whose template is a letter: the template's text (else the request's notes) to the provider.
+-- The letter of a request whose template is a letter: the template's text (else the request's notes) to the provider.
 CREATE OR REPLACE FUNCTION "srptProviderLetter"("criProviderRequestDocumentationID" double precision DEFAULT 0)
 RETURNS TABLE ("Notes" text, "ProviderName" text, "GreetingHeader" text, "AgencyName" text, "AgencyPhone" text, "AgencyStreetAddress" text,
                "SpecialistName" text, "SpecialistTitle" text, "AgencyCityState" text, "ProviderAddress1" text, "ProviderAddress2" text, "ProviderCity" text,
@@ -1065,7 +1065,7 @@ LANGUAGE sql STABLE AS $$
     FROM "rpteProviderRequest"("criProviderRequestDocumentationID") x
 $$;
 
--- J231: the teachers of a provider's classrooms (one, or all) in the classroom in the dates, for the staff sign-in sheet.
+-- The teachers of a provider's classrooms (one, or all) in the classroom in the dates, for the staff sign-in sheet.
 CREATE OR REPLACE FUNCTION "srptStaffSignInSheet"("criProviderID" double precision DEFAULT 0, "criClassroomID" double precision DEFAULT 0,
     "criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("LastName" text, "FirstName" text, "AgencyName" text, "ProviderID" integer, "StartDate" timestamp, "ProviderName" text,
@@ -1082,7 +1082,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 3, p."ProviderName", 4, 5, cl."ClassName", t."LastName", t."FirstName"
 $$;
 
--- J228: a line a child and calendar day of the dates (weekends left out when asked) for the children scheduled at the
+-- A line a child and calendar day of the dates (weekends left out when asked) for the children scheduled at the
 -- providers (agency-owned centers: 1, the others: 2, else all) on that day, sorted by child name (SortBy 1) or birth date;
 -- HasService where the day is in the schedule.
 CREATE OR REPLACE FUNCTION "rpteSignInSheet"("criDivisionID" double precision, "criProviderID" double precision, "criClassroomID" double precision,
@@ -1104,7 +1104,7 @@ LANGUAGE sql STABLE AS $$
       AND NOT (coalesce("criHideWeekendDays", false) AND extract(isodow FROM g.d) IN (6, 7))
 $$;
 
--- J228: the standard sign-in sheet.
+-- The standard sign-in sheet.
 CREATE OR REPLACE FUNCTION "srptSignInSheet"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criSortBy" double precision DEFAULT 1, "criHideWeekendDays" boolean DEFAULT false)
@@ -1119,7 +1119,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 3, 4, 5, 6, 7, 8, 9, 10, 11, x.d
 $$;
 
--- J228: the sign-in sheet of the PRINOVIK layout: the standard lines with the agency, provider and family's addresses
+-- The sign-in sheet of the PRINOVIK layout: the standard lines with the agency, provider and family's addresses
 -- and the regular care times of the schedule on each weekday.
 CREATE OR REPLACE FUNCTION "srptSignInSheet_PRINOVIK"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -1148,7 +1148,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 4, 5, 6, 7, 8, 9, 10, 11, 12, x.d
 $$;
 
--- J228: the sign-in sheet of the LANDALIA layout (a line a child and day, weekends included).
+-- The sign-in sheet of the LANDALIA layout (a line a child and day, weekends included).
 CREATE OR REPLACE FUNCTION "srptSignInSheet_LANDALIA"("criDivisionID" double precision DEFAULT 0, "criProviderID" double precision DEFAULT 0,
     "criClassroomID" double precision DEFAULT 0, "criChildCareCenter" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criReportFormat" double precision DEFAULT 1)
@@ -1159,14 +1159,14 @@ LANGUAGE sql STABLE AS $$
     ORDER BY (x.p)."ProviderName", x."ClassName", x.d, x."SortBy"
 $$;
 
--- J228: the legend of the absence types on the sign-in sheets.
+-- The legend of the absence types on the sign-in sheets.
 CREATE OR REPLACE FUNCTION "srptSignInSheet_subAbsenceType"()
 RETURNS TABLE ("AbsenceTypeCode" text, "AbsenceType" text, "Excused" boolean)
 LANGUAGE sql STABLE AS $$
     SELECT "AbsenceTypeCode", "AbsenceType", "Excused" FROM "tlkpAbsenceType" WHERE NOT coalesce("AbsenceTypeInactive", false) ORDER BY "AbsenceTypeCode"
 $$;
 
--- J222: the reminders of families (whose due date falls in the dates), of one reminder type (1 reminders, 2 compliance
+-- The reminders of families (whose due date falls in the dates), of one reminder type (1 reminders, 2 compliance
 -- entries, else both), without the completed ones when asked.
 CREATE OR REPLACE FUNCTION "rpteFamilyReminder"("criStartDate" timestamp, "criStopDate" timestamp, "criReminderType" double precision,
     "criExcludeCompletedReminderCompliance" boolean)
@@ -1178,7 +1178,7 @@ LANGUAGE sql STABLE AS $$
       AND NOT (coalesce("criExcludeCompletedReminderCompliance", false) AND r."CompletionDate" IS NOT NULL)
 $$;
 
--- J222: the provider reminders, as the family ones.
+-- The provider reminders, as the family ones.
 CREATE OR REPLACE FUNCTION "rpteProviderReminder"("criStartDate" timestamp, "criStopDate" timestamp, "criReminderType" double precision,
     "criExcludeCompletedReminderCompliance" boolean)
 RETURNS SETOF "tlnkProviderReminder"
@@ -1189,7 +1189,7 @@ LANGUAGE sql STABLE AS $$
       AND NOT (coalesce("criExcludeCompletedReminderCompliance", false) AND r."CompletionDate" IS NOT NULL)
 $$;
 
--- J222: the family reminders of a division (a specialist's, a family's) due in the dates, by specialist.
+-- The family reminders of a division (a specialist's, a family's) due in the dates, by specialist.
 CREATE OR REPLACE FUNCTION "srptFamilyReview"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criSpecialistID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false,
     "criFamilyID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
@@ -1206,7 +1206,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY s."LastName", s."FirstName", r."DueDate", f."PrimaryLastName"
 $$;
 
--- J222: a family's reminders in the dates (from the family's reminder screen).
+-- A family's reminders in the dates (from the family's reminder screen).
 CREATE OR REPLACE FUNCTION "srptFamilyReminderDate_CARENET"("criFamilyID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL, "criReminderType" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false)
 RETURNS TABLE ("FamilyName" text, "FamilyID" integer, "Description" text, "ReviewDateFormatted" text, "Type" text)
@@ -1219,7 +1219,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r."DueDate"
 $$;
 
--- J222: the provider reminders (a provider's, a specialist's; a division's by its families' schedules) due in the dates.
+-- The provider reminders (a provider's, a specialist's; a division's by its families' schedules) due in the dates.
 CREATE OR REPLACE FUNCTION "srptProviderReminderDate_CARENET"("criStartDate" timestamp DEFAULT NULL, "criStopDate" timestamp DEFAULT NULL,
     "criSpecialistID" double precision DEFAULT 0, "criDivisionID" double precision DEFAULT 0, "criExcludeCompletedReminderCompliance" boolean DEFAULT false,
     "criProviderID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
@@ -1236,7 +1236,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 7, 6, 5, p."ProviderName", r."DueDate"
 $$;
 
--- J222: the dashboard's family reminders: those not completed of the specialists the user is linked to, due within each
+-- The dashboard's family reminders: those not completed of the specialists the user is linked to, due within each
 -- link's days of notice (or already due).
 CREATE OR REPLACE FUNCTION "srptFamilyReminder_Dashboard"("criUserID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
 RETURNS TABLE ("SpecialistName" text, "ExpirationNotice" integer, "DueDate" timestamp, "FamilyName" text, "FamilyID" integer, "Description" text,
@@ -1252,7 +1252,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r."DueDate", f."PrimaryLastName"
 $$;
 
--- J222: the dashboard's provider reminders, as the family ones.
+-- The dashboard's provider reminders, as the family ones.
 CREATE OR REPLACE FUNCTION "srptProviderReminder_Dashboard"("criUserID" double precision DEFAULT 0, "criReminderType" double precision DEFAULT 0)
 RETURNS TABLE ("SpecialistName" text, "ExpirationNotice" integer, "DueDate" timestamp, "ProviderName" text, "ProviderID" integer, "Description" text,
                "Type" text, "ProviderCount" bigint)
@@ -1267,7 +1267,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY r."DueDate", p."ProviderName"
 $$;
 
--- J239: the provider payments (current, or archived for data source 2) moved to another funding source: lines with a
+-- The provider payments (current, or archived for data source 2) moved to another funding source: lines with a
 -- transfer date whose program is the new program of a program transfer, with the original program, the family fees
 -- charged for the child in the service month, within the criteria (TransferFrom/To: the original and new program).
 CREATE OR REPLACE FUNCTION "rpteFundingSourceTransfer"("criDivisionID" double precision, "criDataSource" double precision, "criProviderID" double precision,
@@ -1298,7 +1298,7 @@ LANGUAGE sql STABLE AS $$
       AND ("criServiceStart" IS NULL OR a."StartDate" >= "criServiceStart") AND ("criServiceStop" IS NULL OR a."StartDate" <= "criServiceStop")
 $$;
 
--- J239: the transfer batch: the lines transferred in the transfer dates, with the counts of families and children.
+-- The transfer batch: the lines transferred in the transfer dates, with the counts of families and children.
 CREATE OR REPLACE FUNCTION "srptTransferFundingSourceBatch"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "criProviderID" double precision DEFAULT NULL, "criTransferFrom" double precision DEFAULT NULL, "criTransferTo" double precision DEFAULT NULL,
     "criFamilyID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criExportStart" timestamp DEFAULT NULL,
@@ -1321,7 +1321,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."FromProgram", x."ParentName", x."ChildID", x."StartDate"
 $$;
 
--- J239: the transmittal of the transferred lines of a voucher range.
+-- The transmittal of the transferred lines of a voucher range.
 CREATE OR REPLACE FUNCTION "srptTransferFundingSourceTransmittal"("criDivisionID" double precision DEFAULT 0, "criDataSource" double precision DEFAULT 1,
     "criProviderID" double precision DEFAULT NULL, "criTransferFrom" double precision DEFAULT NULL, "criTransferTo" double precision DEFAULT NULL,
     "criFamilyID" double precision DEFAULT NULL, "criChildID" double precision DEFAULT NULL, "criExportStart" timestamp DEFAULT NULL,
@@ -1338,7 +1338,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY x."ProgramID", x."VoucherID", x."ParentName", x."ChildID"
 $$;
 
--- J241: the voucher lines (the provider payment history's ledger rows, "ppLedger") with their provider, family, child and
+-- The voucher lines (the provider payment history's ledger rows, "ppLedger") with their provider, family, child and
 -- program, and the number of providers; SortValue is the provider name (sort 1), the payee (2), the control number (3)
 -- or the batch and voucher (else), then the family where the family is paid, so that the layouts' payee group (SortValue
 -- and ProviderID) keeps each payee apart. The rows come in the layouts' groups: batch, payee (in the sort's order),
@@ -1387,7 +1387,7 @@ LANGUAGE sql STABLE AS $$
              ct."CareTime", pt."PaymentType", l."Rate", l."StartDate"
 $$;
 
--- J241: the voucher grand totals, a line a batch: its providers' count and its sum taken once for each of them (the
+-- The voucher grand totals, a line a batch: its providers' count and its sum taken once for each of them (the
 -- layout shows GrandTotals over ProviderCount as the batch's total).
 CREATE OR REPLACE FUNCTION "srptVoucher_GrandTotal"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
@@ -1408,7 +1408,7 @@ LANGUAGE sql STABLE AS $$
     GROUP BY v."BatchID" ORDER BY v."BatchID"
 $$;
 
--- J241: the voucher summary by control number: a line a control number, its batch date and total (printed by the
+-- The voucher summary by control number: a line a control number, its batch date and total (printed by the
 -- voucher history's control number layout).
 CREATE OR REPLACE FUNCTION "srptVoucherSummary"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
@@ -1429,7 +1429,7 @@ LANGUAGE sql STABLE AS $$
     GROUP BY v."ControlNumber" ORDER BY v."ControlNumber"
 $$;
 
--- J241: the vouchers of the GARNEVIA layout: a line a child, program and service month.
+-- The vouchers of the GARNEVIA layout: a line a child, program and service month.
 CREATE OR REPLACE FUNCTION "srptVoucher_GARNEVIA"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1452,7 +1452,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY v."ProviderName", 5, 7
 $$;
 
--- J241: the vouchers of the 4Cs layout: the lines numbered within their batch.
+-- The vouchers of the 4Cs layout: the lines numbered within their batch.
 CREATE OR REPLACE FUNCTION "srptVoucher4CsVelvora"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1477,7 +1477,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY v."BatchID", 10
 $$;
 
--- J241: the garnishments withheld from the providers' payments, a line a garnishment and program, with who is paid and
+-- The garnishments withheld from the providers' payments, a line a garnishment and program, with who is paid and
 -- the count of the providers garnished (ProviderCount, on every line: a provider's dense ranks up and down add to it plus one).
 CREATE OR REPLACE FUNCTION "srptProviderGarnishment"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
@@ -1503,7 +1503,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY v."ProviderName", v."ProgramName"
 $$;
 
--- J241: the voucher lines not yet exported that the export would reject: a provider without an AP ID, tax ID or address.
+-- The voucher lines not yet exported that the export would reject: a provider without an AP ID, tax ID or address.
 CREATE OR REPLACE FUNCTION "spVoucherExport_PreExportError"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1532,7 +1532,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."BatchID", l."VoucherID"
 $$;
 
--- J230: the SSA monthly child care listing: each child's schedules in the schedule dates with the family (main or mailing
+-- The SSA monthly child care listing: each child's schedules in the schedule dates with the family (main or mailing
 -- address), its latest income and fee, and the provider; narrowed by the family, child, provider, program (one, or a
 -- comma-separated list), division, specialist, ZIP code, single-parent, Spanish, agency-owned center, child age, income,
 -- rank and size criteria, the others being taken as given; sorted by rank (SortBy) or family name.
@@ -1612,7 +1612,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY CASE WHEN "criSortBy" THEN h."Rank" END, f."PrimaryLastName", f."PrimaryFirstName", c."FirstName", s."StartDate"
 $$;
 
--- J230: the same listing when the program comes as a number (the export sends ProgramID, the report a list).
+-- The same listing when the program comes as a number (the export sends ProgramID, the report a list).
 CREATE OR REPLACE FUNCTION "srptSSAMonthlyChildCare"("criDivisionID" double precision DEFAULT NULL, "criFamilyID" double precision DEFAULT NULL, "criSpecialistID" double precision DEFAULT NULL,
     "criFamilyStatusID" double precision DEFAULT NULL, "criFamilyStatusFrom" timestamp DEFAULT NULL, "criFamilyStatusTo" timestamp DEFAULT NULL,
     "criEthnicityID" double precision DEFAULT NULL, "criNativeLanguageID" double precision DEFAULT NULL, "criSpanish" double precision DEFAULT NULL,
@@ -1655,7 +1655,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptSSAMonthlyChildCare"("criDivisionID", "criFamilyID", "criSpecialistID", "criFamilyStatusID", "criFamilyStatusFrom", "criFamilyStatusTo", "criEthnicityID", "criNativeLanguageID", "criSpanish", "criSingleParent", "criNeedStatusID", "criNeedStatusStartDate", "criNeedStatusStopDate", "criEligibilityID", "criTANF", "criZipCodeFrom", "criZipCodeTo", "criCashAidTermDateFrom", "criCashAidTermDateTo", "criFirstServedFrom", "criFirstServedTo", "criCertStartFrom", "criCertStartTo", "criCertStopFrom", "criCertStopTo", "criFamilyTermShow", "criFamilyTermFrom", "criFamilyTermTo", "criIneligibilityDateFrom", "criIneligibilityDateTo", "criIncomeTotalFrom", "criIncomeTotalTo", "criRankFrom", "criRankTo", "criSizeFrom", "criSizeTo", "criPercentileFrom", "criPercentileTo", "criCurrentFeeEffectiveDateFrom", "criCurrentFeeEffectiveDateTo", "criChildID", "criProgramID"::text, "criProgramGroupID", "criSpecialNeeds", "criExceptionalNeeds", "criSeverelyHandicapped", "criChildStatusID", "criChildStatusFrom", "criChildStatusTo", "criProtectiveServices", "criAgencyOwnedCenter", "criChildAgeFrom", "criChildAgeTo", "criChildTermShow", "criChildTermFrom", "criChildTermTo", "criChildLOAStartFrom", "criChildLOAStartTo", "criChildLOAStopFrom", "criChildLOAStopTo", "criProviderTypeID", "criChildEthnicityID", "criChildRaceID", "criSchoolID", "criSchoolTrackID", "criProviderID", "criScheduleDateFrom", "criScheduleDateTo", "criClassroomID", "criUseMainAddress", "criExport", "criSSAMonthlyChildCareID", "criSSAMonthlyChildCareStatusID", "criSSAMonthlyChildCareStatusFrom", "criSSAMonthlyChildCareStatusTo", "criSSAMonthlyChildCareTermShow", "criSSAMonthlyChildCareTermFrom", "criSSAMonthlyChildCareTermTo", "criSortBy", "criReportFormat")
 $$;
 
--- J232: the stage 1 invoicing comparison: each child of a division scheduled in the dates (CARE) beside the imported
+-- The stage 1 invoicing comparison: each child of a division scheduled in the dates (CARE) beside the imported
 -- county (LRS) row of the same case number and child name, and the imported rows of the dates that match no CARE child.
 -- ExceptionType: 'Matched', 'Dates differ', 'Not in LRS' or 'Not in CARE'.
 CREATE OR REPLACE FUNCTION "srptStage1Invoicing_MasterList"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
@@ -1682,7 +1682,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY coalesce(care."CaseNumber", lrs."CaseNumber"), coalesce(care.child, lrs.child)
 $$;
 
--- J232: the authorization errors: the comparison's lines that do not match.
+-- The authorization errors: the comparison's lines that do not match.
 CREATE OR REPLACE FUNCTION "srptStage1Invoicing_ScheduleExceptions"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("FamilyID" integer, "PrimaryParentName" text, "CaseNumber" text, "PID" text, "ChildName" text, "StartDate" timestamp, "StopDate" timestamp,
@@ -1692,7 +1692,7 @@ LANGUAGE sql STABLE AS $$
     SELECT * FROM "srptStage1Invoicing_MasterList"("criDivisionID", "criStartDate", "criStopDate") m WHERE m."ExceptionType" <> 'Matched'
 $$;
 
--- J232: the name discrepancies: CARE families whose case number is in the import under another participant name.
+-- The name discrepancies: CARE families whose case number is in the import under another participant name.
 CREATE OR REPLACE FUNCTION "srptStage1Invoicing_CaseExceptions"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("CARESpecialistName" text, "FamilyID" integer, "PrimaryParentName" text, "CaseNumber" text, "PID" text, "ParticipantName" text,
@@ -1709,7 +1709,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 1, 4, 3
 $$;
 
--- J232: the monthly activity of the imported rows with an OA description whose service falls in the dates.
+-- The monthly activity of the imported rows with an OA description whose service falls in the dates.
 CREATE OR REPLACE FUNCTION "srptStage1Invoicing_OA"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("LRSOrGEARS" text, "OADescription" text, "CaseNumber" text, "ParticipantLastName" text, "ParticipantFirstName" text, "PID" text,
@@ -1724,7 +1724,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i."OADescription", i."CaseNumber", i."ServiceMonthYear"
 $$;
 
--- J232: the monthly activity of the direct-pay (DPP) rows: the imported rows without an OA description.
+-- The monthly activity of the direct-pay (DPP) rows: the imported rows without an OA description.
 CREATE OR REPLACE FUNCTION "srptStage1Invoicing_DPP"("criDivisionID" double precision DEFAULT 0, "criStartDate" timestamp DEFAULT NULL,
     "criStopDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("LRSOrGEARS" text, "CaseNumber" text, "ParticipantLastName" text, "ParticipantFirstName" text, "PID" text, "ServiceMonthYear" text,
@@ -1738,7 +1738,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY i."CaseNumber", i."ServiceMonthYear"
 $$;
 
--- J234: the subsidized providers (AB378): the providers paid (current or archived ledger, by voucher date) in the dates for
+-- The subsidized providers (AB378): the providers paid (current or archived ledger, by voucher date) in the dates for
 -- the programs, of the provider types (comma-separated IDs, none = all), license-exempt only when licensed providers are
 -- left out, with their licenses, counties, the contract types (program codes) paid and the month; the mailing address
 -- is left blank when asked and the director (contact) named instead of the provider when asked.
