@@ -586,7 +586,7 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
 -- seed: the other system options that the code reads (GetSystemOption in CAREData and CAREWeb, the report classes'
 -- parameters, the SQL functions), each with the value its readers take when it is unset (switches off, the standard
 -- formats, no limits, no dates), so that the options screen, which only changes rows that exist, can set them. The family
--- division history is on: its records are made only by a division transfer while it is on (J024).
+-- division history is on: its records are made only by a division transfer while it is on.
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT v.n, v.v FROM (VALUES
         ('801ASMI', '85'), ('MaxStateMedianFamilyIncomePercentage', '85'), ('AccountClosingDate', ''), ('ChildAgeAsOfDate', ''),
@@ -662,17 +662,17 @@ SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max(
        setval(pg_get_serial_sequence('"tlkpFamilyMember"', 'FamilyMemberID'), (SELECT max("FamilyMemberID") FROM "tlkpFamilyMember")),
        setval(pg_get_serial_sequence('"tlkpRateType"', 'RateTypeID'), (SELECT max("RateTypeID") FROM "tlkpRateType")),
        setval(pg_get_serial_sequence('"tlkpCareTime"', 'CareTimeID'), (SELECT max("CareTimeID") FROM "tlkpCareTime"));
--- Issue 27 case 9: the schedule's age-bracket notification option (ScheduleRepository.CheckAgeBracket; 0: off).
+-- The schedule's age-bracket notification option (ScheduleRepository.CheckAgeBracket; 0: off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'ScheduleAgeBracket', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" WHERE "OptionName" = 'ScheduleAgeBracket');
--- procs (issue 28 case 9, spCalc_MOT): the MOT calculation switch that the family fee projection reads (off).
+-- The MOT calculation switch (spCalc_MOT) that the family fee projection reads (off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'EnableMOTCalculation', '0' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'EnableMOTCalculation');
--- fkeys (issue 25, case 4: foreign keys): NOA type 6, the family letter that the NOA report prints
+-- NOA type 6, the family letter that the NOA report prints
 -- (FamilyNOAReportController), so that a letter's notice names a type that exists.
 INSERT INTO "tlkpNOAType" ("NOATypeID", "NOAType") VALUES (6, 'Family Letter') ON CONFLICT DO NOTHING;
 SELECT setval(pg_get_serial_sequence('"tlkpNOAType"', 'NOATypeID'), (SELECT max("NOATypeID") FROM "tlkpNOAType"));
--- data (issue 32, case 3): communication type 1, which every child emergency contact takes (ChildEmergencyContactRepository);
+-- Communication type 1, which every child emergency contact takes (ChildEmergencyContactRepository);
 -- the family fee ledger's transaction types by the codes the code names: 01 the family fee (CashReceiptEntryController,
 -- ARTransactionReport), 02 a payment (offered on cash receipt entry, whose new receipt takes type 2: CashReceiptEntryController
 -- RequeryTransaction), 03 a fee adjustment, 04 a payment plan's rows.

@@ -1,4 +1,4 @@
--- Case management procedures that its repositories call (issue 27, case 9).
+-- Case management procedures that its repositories call.
 
 -- The E-List import's child (C line, Home/UpdateImportEListRecord): the child added to the family under the ID the
 -- screen took, its gender, ethnicity and special need by their codes, its grade level by ID; the count of rows added.
