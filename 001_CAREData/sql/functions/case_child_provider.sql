@@ -87,7 +87,7 @@ LANGUAGE sql STABLE AS $$
                    AND coalesce(n."StartDate", '-infinity') <= current_date AND coalesce(n."StopDate", 'infinity') >= current_date)
 $$;
 
--- ScheduleRepository / ChildProgramRepository NOATemplateList and NOATemplateCount (listed for case-family; the
+-- ScheduleRepository / ChildProgramRepository NOATemplateList and NOATemplateCount (the
 -- schedule and program screens need them): the NOA templates of the category that apply to the family on the date,
 -- those of no program and those of a program that one of the family's children is scheduled in then.
 CREATE OR REPLACE FUNCTION "NOATemplateList"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
@@ -261,7 +261,7 @@ LANGUAGE sql STABLE AS $$
         "criWeeklyHoursRegular", "criWeeklyHoursVacation", "criUseCurrentDate", "criTemp") v
 $$;
 
--- ChildValidator.ValidateTermDateCascade (listed as unreached; the child update runs it): 0 with no termination
+-- ChildValidator.ValidateTermDateCascade (the child update runs it): 0 with no termination
 -- date, 2 when a payment of the child (tblProviderPaymentQueue) runs past the date, else 1. Above 1 fails.
 CREATE OR REPLACE FUNCTION "sfrmChild_ValidateTermDateCascade"("criChildID" integer DEFAULT NULL, "criTermDate" timestamp DEFAULT NULL)
 RETURNS integer
@@ -271,7 +271,7 @@ LANGUAGE sql STABLE AS $$
                 ELSE 1 END
 $$;
 
--- FamilyLockBy8501Validator (listed as unreached; every schedule save runs it): whether the schedule's dates are
+-- FamilyLockBy8501Validator (every schedule save runs it): whether the schedule's dates are
 -- clear of the family's 8501 lock, the latest effective date in tblFENVARIO8501Queue. A start (criCalledField
 -- 'StartDate') or stop date before the lock is refused, with the lock date as ErrorMessage.
 CREATE OR REPLACE FUNCTION "Schedule_ValidateFamilyLock"("criScheduleID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
@@ -283,7 +283,7 @@ LANGUAGE sql STABLE AS $$
     FROM (SELECT max(q."EffectiveDate") AS lockdate FROM "tblFENVARIO8501Queue" q WHERE q."FamilyID" = "criFamilyID") l
 $$;
 
--- ScheduleRepository.ScheduleCertificationDates (listed as unreached; every schedule save runs it): the
+-- ScheduleRepository.ScheduleCertificationDates (every schedule save runs it): the
 -- certification dates of the child's family.
 CREATE OR REPLACE FUNCTION "ScheduleCertificationDates"("criChildID" integer DEFAULT NULL)
 RETURNS TABLE ("CertStartDate" timestamp, "CertStopDate" timestamp)
@@ -541,7 +541,7 @@ LANGUAGE sql STABLE AS $$
     WHERE t."ScheduleID" = "criScheduleID" AND pt."PaymentTypeCode" = "sfrmSchedule_ValidateMaxHoursPerWeek"."PaymentTypeCode" AND t."WeeklyHours" > "criMaxHours"
 $$;
 
--- ChildEmergencyContactRepository.List (listed for utilities; the child's contacts tab needs it): the child's
+-- ChildEmergencyContactRepository.List (the child's contacts tab needs it): the child's
 -- family's parents as contacts (ContactTypeID 1 primary, 2 secondary; ID -2 and -1, as FindFamilyContact reads them), with their phones.
 CREATE OR REPLACE FUNCTION "ChildEmergencyContact_lstContact"("criChildID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Name" text, "ContactTypeID" smallint, "ContactInfoTypeID" integer, "HomePhoneNumber" text,
@@ -607,7 +607,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY 6 DESC, 5 DESC, 4 DESC, 3 DESC
 $$;
 
--- ChildTransferRepository.Create (listed for utilities; the child's transfer tab needs it): the child moves to
+-- ChildTransferRepository.Create (the child's transfer tab needs it): the child moves to
 -- family criFamilyIDTo, recorded in tblChildTransfer with the family it came from.
 CREATE OR REPLACE FUNCTION "ChildTransfer"("criChildID" integer DEFAULT NULL, "criFamilyIDTo" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL)
 RETURNS void
@@ -618,7 +618,7 @@ LANGUAGE sql AS $$
     WHERE c."ChildID" = "criChildID";
 $$;
 
--- ScheduleFixedFeeController (listed for utilities; the schedule's fixed-fee tab needs it): the programs of the
+-- ScheduleFixedFeeController (the schedule's fixed-fee tab needs it): the programs of the
 -- schedule's rows, to charge a fixed fee under.
 CREATE OR REPLACE FUNCTION "Schedule_subFixedFee_Program"("criScheduleID" integer DEFAULT NULL)
 RETURNS TABLE ("ProgramID" integer, "ProgramName" text)
@@ -627,7 +627,7 @@ LANGUAGE sql STABLE AS $$
     WHERE d."ScheduleID" = "criScheduleID" ORDER BY p."ProgramName"
 $$;
 
--- ScheduleNOACertificateRepository.Create (listed for utilities; the schedule's certificate tab needs it): a
+-- ScheduleNOACertificateRepository.Create (the schedule's certificate tab needs it): a
 -- certificate with a copy of the schedule as it stands (and, with criIncludeAllChildren, of the schedules of the
 -- child's brothers and sisters with the same provider in effect then); its ID.
 CREATE OR REPLACE FUNCTION "InsertCertificate"("criScheduleID" integer DEFAULT NULL, "criCreationDate" timestamp DEFAULT NULL,
@@ -678,7 +678,7 @@ LANGUAGE sql STABLE AS $$
     FROM days
 $$;
 
--- ChildAbsenceRepository.ValidateBestInterest (listed for payment; the absence screen's check needs it): the days
+-- ChildAbsenceRepository.ValidateBestInterest (the absence screen's check needs it): the days
 -- of best-interest absence (types coded BI) the child has in the fiscal year (from 1 July) of the start date,
 -- leaving out the absence being edited, with the new absence's days added when it is of such a type.
 CREATE OR REPLACE FUNCTION "ChildAbsence_ValidateBestInterest"("criChildAbsenceID" integer DEFAULT NULL,
@@ -1061,7 +1061,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY l."LogDate" DESC NULLS LAST, l."ProviderLogID" DESC
 $$;
 
--- ChildSpecialNeedRepository.SetSpecialNeeds (listed for utilities; adding a special need runs it): each schedule
+-- ChildSpecialNeedRepository.SetSpecialNeeds (adding a special need runs it): each schedule
 -- of the child takes the special-needs RMR multiplier when a special need of the child overlaps its dates.
 CREATE OR REPLACE FUNCTION "SetSpecialNeedsRMRCheckBoxes"("criChildID" integer DEFAULT NULL)
 RETURNS void

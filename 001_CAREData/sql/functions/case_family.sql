@@ -4,7 +4,7 @@ SET check_function_bodies = off;
 
 -- The family search (Family/Search, FamilyRepository.Search): SearchFamilyNew's criteria over every row, the cell
 -- phone and e-mail boxes narrowing further (the cell phone searched among the phones of the chosen parents).
--- SearchFamily is listed for the utilities helper; the family case file needs it first.
+-- The family case file needs SearchFamily first.
 CREATE OR REPLACE FUNCTION "SearchFamily"("criFamilyID" integer DEFAULT NULL, "criPrimarySecondary" smallint DEFAULT NULL,
     "criFamilyName" text DEFAULT NULL, "criCaseNumber" text DEFAULT NULL, "criSSN" text DEFAULT NULL,
     "criPhoneNumber" text DEFAULT NULL, "criCellPhoneNumber" text DEFAULT NULL, "criEmail" text DEFAULT NULL,
@@ -42,7 +42,7 @@ $$;
 
 -- Family fees (FamilyIncomeFeeHistoryRepository.CalculateFamilyFee). An income record's totals: the monthly income
 -- amounts whose income source applies to the subsidy, and those that apply to the food program.
--- sfrmFamilyIncomeFee_IncomeTotal is listed with the unreached procedures; the fee calculation runs it.
+-- The fee calculation runs sfrmFamilyIncomeFee_IncomeTotal.
 CREATE OR REPLACE FUNCTION "sfrmFamilyIncomeFee_IncomeTotal"("criIncomeFeeID" integer DEFAULT NULL)
 RETURNS TABLE ("IncomeTotal" numeric, "FoodProgramIncomeTotal" numeric)
 LANGUAGE sql STABLE AS $$
@@ -54,7 +54,7 @@ $$;
 
 -- How many of an income record's incomes come from a source that does not count towards the subsidy (such income
 -- carries no fee: CalculateFamilyFee waives the fee when the option SetWaiveFeeForIncomeEntryBasedOnIncomeSource
--- is on). Listed for the case-child-provider helper; the fee calculation runs it.
+-- is on). The fee calculation runs it.
 CREATE OR REPLACE FUNCTION "RequeryWaiveFee"("criIncomeFeeID" integer DEFAULT NULL) RETURNS SETOF integer
 LANGUAGE sql STABLE AS $$
     SELECT count(*)::integer FROM "tlnkFamilyIncome" i JOIN "tlkpIncomeSource" s ON s."IncomeSourceID" = i."IncomeSourceID"
@@ -268,7 +268,7 @@ $$;
 
 -- A family's income/fee records (all of them, or the one criIncomeFeeID names), newest first, each with its food
 -- program status, whether the family was on cash aid (CalWORKs) on its effective date, and the fees its size and
--- income give (FamilyIncomeFeeHistoryRepository.List and Find). Listed for the utilities helper; the family income
+-- income give (FamilyIncomeFeeHistoryRepository.List and Find). The family income
 -- and fee screens need it first.
 CREATE OR REPLACE FUNCTION "FamilyIncomeFeeHistory_Detail"("criFamilyID" integer DEFAULT NULL,
     "criEffectiveDate" timestamp DEFAULT NULL, "criIncomeFeeID" integer DEFAULT NULL)
@@ -299,7 +299,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY h."EffectiveDate" DESC, h."IncomeFeeID" DESC
 $$;
 
--- The database server's version and names (Home/About). Listed for the case-child-provider helper; About needs it.
+-- The database server's version and names (Home/About).
 CREATE OR REPLACE FUNCTION "GetSQLInformation"()
 RETURNS TABLE ("SQLVersion" text, "DataBaseName" text, "ServerName" text)
 LANGUAGE sql STABLE AS $$
@@ -441,7 +441,7 @@ LANGUAGE sql STABLE AS $$
 $$;
 
 -- Paid attendance (tblAttendanceHistory) of the family's children after a termination date: the case information
--- screen refuses a termination date that payments already follow. Listed with the unreached procedures; every case
+-- screen refuses a termination date that payments already follow. Every case
 -- information save runs it.
 CREATE OR REPLACE FUNCTION "sfrmFamily_ValidateTermDateCascade"("criFamilyID" integer DEFAULT NULL, "criTermDate" timestamp DEFAULT NULL)
 RETURNS integer LANGUAGE sql STABLE AS $$
