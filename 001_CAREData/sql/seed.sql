@@ -427,7 +427,7 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
     (375, 'providerEnrollmentCountReport', 'Provider Enrollment Count', 2, 'providerEnrollmentCountReport'),
     (376, 'SMSUtilityForm', 'SMSUtilityForm', 1, 'SMSUtilityForm');
 
--- case-family: the security objects that the family case file names for its fields and tabs (FamilyController
+-- The security objects that the family case file names for its fields and tabs (FamilyController
 -- SubFormSecurity; SSN, birth date and attendance code are saved only where their object grants it; the income/fee
 -- record's fee type and schedule fields), and the option
 -- that picks where a family's children's programs are read (0: child programs).
@@ -439,12 +439,12 @@ WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = n);
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
 SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'ProgramSource', '0';
 
--- reports-a: the security object that the agency voucher summary report names.
+-- The security object that the agency voucher summary report names.
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'AgencyVoucherSummary', 'Agency Voucher Summary', 2, 'AgencyVoucherSummary'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'AgencyVoucherSummary');
 
--- reports-c: the security object that the family fee payment receipt report names, and the family fee statement's
+-- The security object that the family fee payment receipt report names, and the family fee statement's
 -- layout (0: the standard statement), which the statement report compares without a default.
 INSERT INTO "tlkpOption" ("OptionID", "OptionName", "OptionValue")
 SELECT (SELECT max("OptionID") FROM "tlkpOption") + 1, 'FamilyFeeStatement', '0'
@@ -453,7 +453,7 @@ INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'FamilyFeePaymentReceipt', 'Family Fee Payment Receipt', 2, 'FamilyFeePaymentReceipt'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'FamilyFeePaymentReceipt');
 
--- reports-d: the security object of the report preview (PreviewReportController checks the report's view right).
+-- The security object of the report preview (PreviewReportController checks the report's view right).
 INSERT INTO "tlkpObject" ("ObjectID", "ObjectName", "ObjectAlias", "ObjectTypeID", "CARENETObjectName")
 SELECT (SELECT max("ObjectID") FROM "tlkpObject") + 1, 'PreviewReport', 'Preview Report', 2, 'PreviewReport'
 WHERE NOT EXISTS (SELECT 1 FROM "tlkpObject" o WHERE o."CARENETObjectName" = 'PreviewReport');
@@ -486,12 +486,12 @@ BEGIN
 END
 $$;
 
--- case-child-provider: the schedule screens list the family fee descriptions after their own "Private/Full Fee",
+-- The schedule screens list the family fee descriptions after their own "Private/Full Fee",
 -- keyed 1 (ScheduleController.Show, Enrollment): the descriptions are numbered from 2.
 SELECT setval(pg_get_serial_sequence('"tblFamilyFeeDescription"', 'FamilyFeeDescriptionID'),
               greatest(2, (SELECT coalesce(max("FamilyFeeDescriptionID"), 0) + 1 FROM "tblFamilyFeeDescription")), false);
 
--- case-child-provider: the form control properties the child screens read (ChildController reads
+-- The form control properties the child screens read (ChildController reads
 -- frmChild.Dec2Age's Visible property to decide whether the fiscal-year age shows; hidden here).
 INSERT INTO "tlkpProperty" ("PropertyType", "PropertyName", "PropertyAlias")
     SELECT 1, 'Visible', 'Visible' WHERE NOT EXISTS (SELECT 1 FROM "tlkpProperty" WHERE "PropertyName" = 'Visible');
@@ -551,16 +551,16 @@ INSERT INTO "tlkpPaymentType" ("PaymentType", "PaymentTypeCode", "ShowTSE")
 -- The relationship that the child's emergency contacts give the family's parents (code 01).
 INSERT INTO "tlkpRelationship" ("Relationship", "RelationshipCode")
     SELECT 'Parent', '01' WHERE NOT EXISTS (SELECT 1 FROM "tlkpRelationship" WHERE "RelationshipCode" = '01');
--- reports-d: the system options that the pre-voucher, nine data elements and 9600 reports read without a default
+-- The system options that the pre-voucher, nine data elements and 9600 reports read without a default
 -- (the standard formats; switches off).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT v.n, v.v FROM (VALUES ('PreVoucherTSReportFormat', '1'), ('PreVoucherErrorReport', 'False'), ('NineDataElementsFormat', '1'),
         ('HideEffectiveDate', 'False'), ('ShowEmploymentNotes', 'False'), ('Enable9600FamilyFeeProjection', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
--- utilities: the case number input mask switch that the system options screen reads without a default (off: one mask).
+-- The case number input mask switch that the system options screen reads without a default (off: one mask).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'MultipleCaseNumberMask', 'False' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'MultipleCaseNumberMask');
--- reports-c: the family notice of action's layout options, read without a default (ZENROVEX 10: the default layout,
+-- The family notice of action's layout options, read without a default (ZENROVEX 10: the default layout,
 -- whose action forms the notice screen has; the others their standard ones; fee projections off), and the NOA screen's "print first page only" default
 -- (frmFamilyNOAEdit.PrintFirstPageOnly's DefaultValue, off) that the NOA report reads.
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
@@ -580,10 +580,10 @@ INSERT INTO "tlnkObjectControlProperty" ("ObjectControlID", "PropertyID", "Value
     SELECT c."ObjectControlID", p."PropertyID", 'False', false FROM "tlkpObjectControl" c JOIN "tlkpObject" o ON o."ObjectID" = c."ObjectID", "tlkpProperty" p
     WHERE o."ObjectName" = 'frmFamilyNOAEdit' AND c."CARENETControlName" = 'PrintFirstPageOnly' AND p."PropertyName" = 'DefaultValue'
       AND NOT EXISTS (SELECT 1 FROM "tlnkObjectControlProperty" x WHERE x."ObjectControlID" = c."ObjectControlID" AND x."PropertyID" = p."PropertyID");
--- coordinator: the certificate layout option that the family certificate reads without a default (1: the standard layout).
+-- The certificate layout option that the family certificate reads without a default (1: the standard layout).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT 'CertificateFormat', '1' WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = 'CertificateFormat');
--- seed: the other system options that the code reads (GetSystemOption in CAREData and CAREWeb, the report classes'
+-- The other system options that the code reads (GetSystemOption in CAREData and CAREWeb, the report classes'
 -- parameters, the SQL functions), each with the value its readers take when it is unset (switches off, the standard
 -- formats, no limits, no dates), so that the options screen, which only changes rows that exist, can set them. The family
 -- division history is on: its records are made only by a division transfer while it is on.
@@ -629,11 +629,11 @@ INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
         ('BiweeklyMultiplier', '0'), ('SemiMonthlyMultiplier', '0'), ('MonthlyMultiplier', '0'), ('BimonthlyMultiplier', '0'),
         ('AnnuallyMultiplier', '0')) v(n, v)
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = v.n);
--- seed: the column titles of the payment queue and voucher history lists (ProviderPaymentQueueLabel1-7, VoucherHistoryLabel1-7).
+-- The column titles of the payment queue and voucher history lists (ProviderPaymentQueueLabel1-7, VoucherHistoryLabel1-7).
 INSERT INTO "tlkpOption" ("OptionName", "OptionValue")
     SELECT p || i, '' FROM unnest(ARRAY['ProviderPaymentQueueLabel', 'VoucherHistoryLabel']) p, generate_series(1, 7) i
     WHERE NOT EXISTS (SELECT 1 FROM "tlkpOption" o WHERE o."OptionName" = p || i);
--- seed: the fixed lookup rows that the code names by code or id and no screen makes. Family note types: 01 a case note,
+-- The fixed lookup rows that the code names by code or id and no screen makes. Family note types: 01 a case note,
 -- 02 a text message (FamilyCaseNoteRepository). NOA types: 0 a template's "none" (not offered),
 -- 5 the one a new notice takes (FamilyNOAController.Add,
 -- FamilyIncomeFeeHistoryRepository.GenerateNOA), 1 the notice report's default (FamilyNOADefaultNOAType), 2 and 4 the

@@ -636,7 +636,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY k."ProviderName", k."ClassName", k."FoodProgramEligibilityStatusCode", k."LastName", k."FirstName"
 $$;
 
--- The provider payment requests the criteria select: each schedule's months (reports-a's rptaTimeSheets) kept by the
+-- The provider payment requests the criteria select: each schedule's months (rptaTimeSheets of reports_a.sql) kept by the
 -- variable (1 variable schedules, 0 the others), multiple sites (1 children with more than one provider that month,
 -- 0 one), paperless (1 paperless providers, 0 the others) and previously invoiced (without it, months that have an
 -- attendance sheet already are left out) criteria.
