@@ -571,8 +571,8 @@ CREATE OR REPLACE FUNCTION "FamilyFee_Summary"(totals jsonb, "criDivisionID" int
 RETURNS TABLE ("FamilyID" integer, "PrimaryFirstName" text, "PrimaryLastName" text, "DivisionID" integer, "Division" text,
     "SpecialistID" integer, "FirstName" text, "LastName" text, "Total" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."DivisionID", d."Division"::text, sp."SpecialistID",
-           sp."FirstName"::text, sp."LastName"::text, (t.value)::numeric
+    SELECT f."FamilyID", f."PrimaryFirstName", f."PrimaryLastName", f."DivisionID", d."Division", sp."SpecialistID",
+           sp."FirstName", sp."LastName", (t.value)::numeric
     FROM jsonb_each_text(totals) t JOIN "tblFamily" f ON f."FamilyID" = t.key::integer
     LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
     LEFT JOIN LATERAL (SELECT s."SpecialistID", s."FirstName", s."LastName" FROM "tlnkFamilySpecialist" fs
@@ -960,7 +960,7 @@ RETURNS TABLE ("ResultID" integer, "Division" text, "FamilyID" integer, "FamilyN
     "RealCareTimeID" integer, "RealCareTime" text, "RealUnits" numeric, "RealRate" numeric, "RealTotal" numeric,
     "AdjustmentTotal" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT a."ResultID", d."Division"::text, a."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", a."StartDate",
+    SELECT a."ResultID", d."Division", a."FamilyID", f."PrimaryLastName" || ', ' || f."PrimaryFirstName", a."StartDate",
            a."StopDate", a."ChildID", c."FirstName" || ' ' || c."LastName", a."ProgramID",
            (SELECT fs."SpecialistID" FROM "tlnkFamilySpecialist" fs WHERE fs."FamilyID" = a."FamilyID" ORDER BY fs."PrimarySpecialist" DESC LIMIT 1),
            a."PaymentTypeID", pt."PaymentType", a."RateTypeID", rt."RateType", a."CareTimeID", ct."CareTime", a."Units", a."Rate",
@@ -1033,8 +1033,8 @@ LANGUAGE sql STABLE AS $$
     WITH l AS (SELECT * FROM "FamilyFee_Ledger"("criDataSource")),
     bal AS (SELECT l."InvoiceID", sum(l."Total") AS balance FROM l WHERE NOT l."Void" GROUP BY l."InvoiceID")
     SELECT l."InvoiceID" || '-' || l."TransactionTypeID" || '-' || to_char(l."InvoiceDate", 'YYYYMMDD') || '-' || l."Void"::integer,
-           d."Division"::text, l."FamilyID", l."InvoiceID", l."InvoiceDate", to_char(l."InvoiceDate", 'MM/DD/YYYY'),
-           l."TransactionTypeID"::smallint, t."TransactionType"::text, CASE WHEN l."Void" THEN 'Yes' ELSE 'No' END,
+           d."Division", l."FamilyID", l."InvoiceID", l."InvoiceDate", to_char(l."InvoiceDate", 'MM/DD/YYYY'),
+           l."TransactionTypeID"::smallint, t."TransactionType", CASE WHEN l."Void" THEN 'Yes' ELSE 'No' END,
            sum(greatest(l."Total", 0)), sum(greatest(-l."Total", 0)), CASE WHEN l."Void" THEN 0 ELSE sum(l."Total") END,
            max(l."ReferenceNo"), coalesce(bal.balance, 0)
     FROM l JOIN "tblFamily" f ON f."FamilyID" = l."FamilyID" LEFT JOIN "tlkpDivision" d ON d."DivisionID" = f."DivisionID"
@@ -1059,7 +1059,7 @@ RETURNS TABLE ("InvoiceID" integer, "TransactionType" text, "InvoiceDate" timest
     "ProgramID" integer, "ProviderID" integer, "StartDate" timestamp, "StopDate" timestamp, "PaymentType" text, "RateType" text,
     "CareTime" text, "ReferenceNumber" text, "Description" text, "Units" numeric, "Rate" numeric, "Total" numeric)
 LANGUAGE sql STABLE AS $$
-    SELECT l."InvoiceID", t."TransactionType"::text, l."InvoiceDate", l."LedgerDate", l."ChildID", coalesce(l."ProgramID", 0), l."ProviderID",
+    SELECT l."InvoiceID", t."TransactionType", l."InvoiceDate", l."LedgerDate", l."ChildID", coalesce(l."ProgramID", 0), l."ProviderID",
            l."StartDate", l."StopDate", pt."PaymentType", rt."RateType", ct."CareTime", l."ReferenceNo", coalesce(l."Description", ''), l."Units", l."Rate", l."Total"
     FROM "FamilyFee_Ledger"("criDataSource") l LEFT JOIN "tlkpTransactionType" t ON t."TransactionTypeID" = l."TransactionTypeID"
     LEFT JOIN "tlkpPaymentType" pt ON pt."PaymentTypeID" = l."PaymentTypeID" LEFT JOIN "tlkpRateType" rt ON rt."RateTypeID" = l."RateTypeID"

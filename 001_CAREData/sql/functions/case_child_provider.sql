@@ -813,7 +813,7 @@ RETURNS TABLE ("ProviderGarnishmentID" integer, "ProviderID" integer, "Garnishme
     "GarnishmentRate" numeric, "GarnishmentTotal" numeric, "TotalDeducted" numeric, "StartDate" timestamp, "StopDate" timestamp,
     "GarnishmentRateDisplay" text, "GarnishmentTypeDisplay" text, "PayToName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT g."ProviderGarnishmentID", g."ProviderID", g."GarnishmentType"::smallint, g."PayTo", g."GarnishmentRate", g."GarnishmentTotal",
+    SELECT g."ProviderGarnishmentID", g."ProviderID", g."GarnishmentType", g."PayTo", g."GarnishmentRate", g."GarnishmentTotal",
            "ProviderGarnishmentDeducted"(g."ProviderGarnishmentID"),
            g."StartDate", g."StopDate",
            CASE WHEN g."GarnishmentType" = 1 THEN to_char(g."GarnishmentRate", 'FM990.00') || '%' ELSE to_char(g."GarnishmentRate", 'FM$999,999,990.00') END,
@@ -991,7 +991,7 @@ $$;
 CREATE OR REPLACE FUNCTION "GetPriorIncome"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL)
 RETURNS TABLE ("EffectiveDate" timestamp, "IncomeTotal" numeric, "Size" smallint, "FamilyFeeType" smallint)
 LANGUAGE sql STABLE AS $$
-    SELECT h."EffectiveDate", h."IncomeTotal", h."Size"::smallint, coalesce(h."FamilyFeeType", 0)::smallint FROM "tblFamilyIncomeFeeHistory" h
+    SELECT h."EffectiveDate", h."IncomeTotal", h."Size", coalesce(h."FamilyFeeType", 0)::smallint FROM "tblFamilyIncomeFeeHistory" h
     WHERE h."FamilyID" = "criFamilyID" AND h."EffectiveDate" < coalesce("criEffectiveDate", 'infinity')
     ORDER BY h."EffectiveDate" DESC LIMIT 1
 $$;

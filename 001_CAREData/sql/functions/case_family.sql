@@ -750,7 +750,7 @@ CREATE OR REPLACE FUNCTION "FamilyNotes_CopyToProviderLog"("criFamilyNotesID" in
 RETURNS integer
 LANGUAGE sql AS $$
     INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "Viewed", "EntryUserID", "EntryDate")
-    SELECT "spGetNextID"('ProviderLogID'::text), "criProviderID", coalesce("criLogDate", n."NotesDate"), coalesce("criLogNotes", n."Notes"), false, "criUserID", localtimestamp
+    SELECT "spGetNextID"('ProviderLogID'), "criProviderID", coalesce("criLogDate", n."NotesDate"), coalesce("criLogNotes", n."Notes"), false, "criUserID", localtimestamp
     FROM (SELECT NULL) x LEFT JOIN "tlnkFamilyNotes" n ON n."FamilyNotesID" = "criFamilyNotesID"
     RETURNING "ProviderLogID"
 $$;
@@ -1207,7 +1207,7 @@ BEGIN
         WHERE p.id IS NOT NULL AND NOT EXISTS (SELECT 1 FROM "tblClassroom" c WHERE c."ProviderID" = p.id
             AND c."ClassName" IS NOT DISTINCT FROM t."Classname" AND c."RoomNumber" IS NOT DISTINCT FROM t."RoomNumber");
     INSERT INTO "tlnkProviderLog" ("ProviderLogID", "ProviderID", "LogDate", "LogNotes", "Viewed", "EntryDate")
-        SELECT "spGetNextID"('ProviderLogID'::text), p.id, t."LogDate", t."LogNotes", false, localtimestamp
+        SELECT "spGetNextID"('ProviderLogID'), p.id, t."LogDate", t."LogNotes", false, localtimestamp
         FROM "timpProviderLog" t CROSS JOIN LATERAL (SELECT "cf_ImportedProviderID"(t."ProviderID") AS id) p WHERE p.id IS NOT NULL;
     INSERT INTO "tlnkProviderNonOperationalDays" ("ProviderID", "ClassroomID", "NonOperationalDate", "NonOperationalPay", "EntryDate")
         SELECT p.id, (SELECT min(c."ClassroomID") FROM "tblClassroom" c WHERE c."ProviderID" = p.id AND c."ClassName" = t."ClassName"

@@ -130,8 +130,8 @@ $$;
 CREATE OR REPLACE FUNCTION "lstReport_CARENET"("criReportGroupID" integer DEFAULT NULL, "criCurrentUserID" integer DEFAULT NULL)
 RETURNS TABLE ("GroupID" integer, "ReportID" integer, "Report" text, "CanView" integer, "CARENETObjectName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT g."GroupID"::integer, o."ObjectID"::integer, o."ObjectAlias"::text,
-           CASE WHEN s."CanView" THEN 1 ELSE 0 END, o."CARENETObjectName"::text
+    SELECT g."GroupID", o."ObjectID", o."ObjectAlias",
+           CASE WHEN s."CanView" THEN 1 ELSE 0 END, o."CARENETObjectName"
     FROM "tlkpObject" o
     JOIN "tlkpObjectType" t ON t."ObjectTypeID" = o."ObjectTypeID" AND t."ObjectType" = 'Report'
     CROSS JOIN (SELECT CASE WHEN coalesce("criReportGroupID", 0) = 0 THEN u."GroupID" ELSE "criReportGroupID" END AS "GroupID"
@@ -144,8 +144,8 @@ $$;
 CREATE OR REPLACE FUNCTION "Notification"("criUserID" integer DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "NotificationType" text, "Description" text, "ScheduleID" integer, "EntryDate" timestamp)
 LANGUAGE sql STABLE AS $$
-    SELECT n."SchedulePaymentNoteID"::integer, 'Payment Note'::text, n."NoteDescription"::text, n."ScheduleID"::integer,
-           n."EntryDate"::timestamp
+    SELECT n."SchedulePaymentNoteID", 'Payment Note'::text, n."NoteDescription", n."ScheduleID",
+           n."EntryDate"
     FROM "tblSchedulePaymentNote" n JOIN "tblSchedule" s ON s."ScheduleID" = n."ScheduleID"
     WHERE NOT n."MarkRead" AND s."UserID" = "criUserID"
     ORDER BY n."EntryDate" DESC

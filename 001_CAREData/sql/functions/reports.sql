@@ -6,7 +6,7 @@
 CREATE OR REPLACE FUNCTION "srptCertificate_Text"("criAmendment" boolean DEFAULT NULL)
 RETURNS TABLE ("CertificateText" text)
 LANGUAGE sql STABLE AS $$
-    SELECT t."CertificateText"::text FROM "tlkpCertificateText" t
+    SELECT t."CertificateText" FROM "tlkpCertificateText" t
     WHERE t."Amendment" = coalesce("criAmendment", false)
     ORDER BY t."CertificateTextID"
 $$;
@@ -14,7 +14,7 @@ $$;
 CREATE OR REPLACE FUNCTION "srptCertificate_Text_Spanish"("criAmendment" boolean DEFAULT NULL)
 RETURNS TABLE ("CertificateText" text)
 LANGUAGE sql STABLE AS $$
-    SELECT t."CertificateTextSpanish"::text FROM "tlkpCertificateText" t
+    SELECT t."CertificateTextSpanish" FROM "tlkpCertificateText" t
     WHERE t."Amendment" = coalesce("criAmendment", false)
     ORDER BY t."CertificateTextID"
 $$;

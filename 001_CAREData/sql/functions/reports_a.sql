@@ -1663,7 +1663,7 @@ LANGUAGE sql STABLE AS $$
            CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailCity" ELSE p."City" END,
            CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailState" ELSE p."State" END,
            CASE WHEN addr = 2 AND p."MailAddress1" IS NOT NULL THEN p."MailZipCode" ELSE p."ZipCode" END, p."Phone",
-           cl."ClassroomID", cl."ClassName", cl."MaximumEnrollment"::int,
+           cl."ClassroomID", cl."ClassName", cl."MaximumEnrollment",
            (SELECT count(DISTINCT y."ChildID") FROM k y WHERE y."ClassroomID" = k."ClassroomID" AND y.d = k.d), t."FirstName", t."LastName",
            c."ChildID", c."FirstName", c."LastName",
            (SELECT min(sd."StartTime") FROM "tblScheduleDetail" sd WHERE sd."ScheduleID" = k."ScheduleID"),

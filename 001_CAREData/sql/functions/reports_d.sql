@@ -383,15 +383,15 @@ RETURNS TABLE ("VoucherNumber" text, "ChildName" text, "StartDate" timestamp, "S
                "CheckDate" timestamp, "ProviderDirectDepositNotificationNumber" text, "Image" bytea)
 LANGUAGE sql STABLE AS $$
     SELECT n."InvoiceNumber", concat_ws(' ', n."DetailDescription1", n."DetailDescription2"), n."PaymentStartDate", n."PaymentStopDate",
-           n."PaymentType", n."InvoiceAmount", sum(n."InvoiceAmount") OVER w, n."EFTNotificationNo"::text, n."ProviderAddress1",
+           n."PaymentType", n."InvoiceAmount", sum(n."InvoiceAmount") OVER w, n."EFTNotificationNo", n."ProviderAddress1",
            n."ProviderCity" || ', ' || n."ProviderState" || ' ' || n."ProviderZipCode",
            '***' || trim(to_char(sum(n."InvoiceAmount") OVER w, '999,999,990.00')) || '***', n."ProviderName", n."VendorID",
-           n."EFTNotificationNo"::text, a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Address1", n."CheckDate",
+           n."EFTNotificationNo", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Address1", n."CheckDate",
            n."CheckNumber"::text, NULL::bytea
     FROM "tblProviderDirectDepositNotification" n
     LEFT JOIN LATERAL (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a ON true
     WHERE (coalesce("criProviderID", 0) = 0 OR n."ProviderID" = "criProviderID")
-      AND (coalesce("criEFTNotificationNo", '') = '' OR n."EFTNotificationNo"::text = "criEFTNotificationNo")
+      AND (coalesce("criEFTNotificationNo", '') = '' OR n."EFTNotificationNo" = "criEFTNotificationNo")
     WINDOW w AS (PARTITION BY n."EFTNotificationNo")
     ORDER BY n."EFTNotificationNo", n."InvoiceNumber"
 $$;

@@ -5,7 +5,7 @@
 CREATE OR REPLACE FUNCTION "SearchProgram"("criProgramID" integer DEFAULT NULL, "criProgramName" text DEFAULT NULL)
 RETURNS TABLE ("Prog_ID" integer, "Program_Name" text)
 LANGUAGE sql STABLE AS $$
-    SELECT p."ProgramID", p."ProgramName"::text FROM "tblProgram" p
+    SELECT p."ProgramID", p."ProgramName" FROM "tblProgram" p
     WHERE (coalesce("criProgramID", 0) = 0 OR p."ProgramID" = "criProgramID")
       AND (coalesce("criProgramName", '') = '' OR p."ProgramName" ILIKE '%' || "criProgramName" || '%')
     ORDER BY p."ProgramName"
@@ -14,7 +14,7 @@ $$;
 CREATE OR REPLACE FUNCTION "SearchRateBook"("criRateBookID" integer DEFAULT NULL, "criRateBookName" text DEFAULT NULL)
 RETURNS TABLE ("ID" integer, "Rate_Book_Name" text)
 LANGUAGE sql STABLE AS $$
-    SELECT r."RateBookID", r."RateBookName"::text FROM "tblRateBook" r
+    SELECT r."RateBookID", r."RateBookName" FROM "tblRateBook" r
     WHERE (coalesce("criRateBookID", 0) = 0 OR r."RateBookID" = "criRateBookID")
       AND (coalesce("criRateBookName", '') = '' OR r."RateBookName" ILIKE '%' || "criRateBookName" || '%')
     ORDER BY r."RateBookName"
@@ -24,7 +24,7 @@ CREATE OR REPLACE FUNCTION "SearchSchool"("criSchoolID" integer DEFAULT NULL, "c
     "criStreetAddress" text DEFAULT NULL, "criCity" text DEFAULT NULL)
 RETURNS TABLE ("School_ID" integer, "School_Name" text, "Street_Address" text, "City" text)
 LANGUAGE sql STABLE AS $$
-    SELECT s."SchoolID", s."SchoolName"::text, s."Address1"::text, s."City"::text FROM "tblSchool" s
+    SELECT s."SchoolID", s."SchoolName", s."Address1", s."City" FROM "tblSchool" s
     WHERE (coalesce("criSchoolID", 0) = 0 OR s."SchoolID" = "criSchoolID")
       AND (coalesce("criSchoolName", '') = '' OR s."SchoolName" ILIKE '%' || "criSchoolName" || '%')
       AND (coalesce("criStreetAddress", '') = '' OR s."Address1" ILIKE '%' || "criStreetAddress" || '%')
@@ -35,7 +35,7 @@ $$;
 CREATE OR REPLACE FUNCTION "SearchSchoolDistrict"("criSchoolDistrictID" integer DEFAULT NULL, "criSchoolDistrictName" text DEFAULT NULL)
 RETURNS TABLE ("Dist_ID" integer, "School_District_Name" text)
 LANGUAGE sql STABLE AS $$
-    SELECT d."SchoolDistrictID", d."SchoolDistrict"::text FROM "tlkpSchoolDistrict" d
+    SELECT d."SchoolDistrictID", d."SchoolDistrict" FROM "tlkpSchoolDistrict" d
     WHERE (coalesce("criSchoolDistrictID", 0) = 0 OR d."SchoolDistrictID" = "criSchoolDistrictID")
       AND (coalesce("criSchoolDistrictName", '') = '' OR d."SchoolDistrict" ILIKE '%' || "criSchoolDistrictName" || '%')
     ORDER BY d."SchoolDistrict"
@@ -48,12 +48,12 @@ RETURNS TABLE ("ProgramID" integer, "ProgramCode" text, "ProgramName" text, "Dep
     "FamilyFeeSchedule" integer, "FamilyFeeDescription" text, "UseProviderRMR" boolean, "UseProviderRMRDisplay" text,
     "RMRDescriptionID" integer, "RMRDescription" text, "Inactive" text)
 LANGUAGE sql STABLE AS $$
-    SELECT p."ProgramID", p."ProgramCode"::text, p."ProgramName"::text, p."Department"::text, p."CostCenter"::text,
+    SELECT p."ProgramID", p."ProgramCode", p."ProgramName", p."Department", p."CostCenter",
            p."MaxAgeLimit"::text, p."TotalEncumb"::text, p."ReimbursementRate"::text,
            p."FamilyFeeSpecialistID", nullif(concat_ws(' ', s."FirstName", s."LastName"), ''),
-           p."FamilyFeeSchedule", f."FamilyFeeDescription"::text,
+           p."FamilyFeeSchedule", f."FamilyFeeDescription",
            p."UseProviderRMR", CASE WHEN p."UseProviderRMR" THEN 'Yes' ELSE 'No' END,
-           p."RMRDescriptionID", r."RMRDescription"::text, CASE WHEN p."Inactive" THEN 'Yes' ELSE 'No' END
+           p."RMRDescriptionID", r."RMRDescription", CASE WHEN p."Inactive" THEN 'Yes' ELSE 'No' END
     FROM "tblProgram" p
     LEFT JOIN "tlkpSpecialist" s ON s."SpecialistID" = p."FamilyFeeSpecialistID"
     LEFT JOIN "tblFamilyFeeDescription" f ON f."FamilyFeeDescriptionID" = p."FamilyFeeSchedule"
@@ -68,12 +68,12 @@ RETURNS TABLE ("SpecialistID" integer, "AgencyID" integer, "FirstName" text, "La
     "Title" text, "Email" text, "Phone" text, "Extension" text, "WorkerNumber" text, "Active" text,
     "SupervisorFirstName" text, "SupervisorLastName" text)
 LANGUAGE sql STABLE AS $$
-    SELECT s."SpecialistID", s."AgencyID", s."FirstName"::text, s."LastName"::text, a."AgencyName"::text,
-           s."Title"::text, s."Email"::text, s."Phone"::text, s."Extension"::text,
-           (SELECT w."WorkerNumber"::text FROM "tlkpSpecialistWorkerNumber" w
+    SELECT s."SpecialistID", s."AgencyID", s."FirstName", s."LastName", a."AgencyName",
+           s."Title", s."Email", s."Phone", s."Extension",
+           (SELECT w."WorkerNumber" FROM "tlkpSpecialistWorkerNumber" w
             WHERE w."SpecialistID" = s."SpecialistID" AND coalesce(w."StartDate", '-infinity') <= localtimestamp
             ORDER BY (coalesce(w."StopDate", 'infinity') >= current_date) DESC, w."StartDate" DESC NULLS LAST LIMIT 1),
-           CASE WHEN s."Active" THEN 'Yes' ELSE 'No' END, s."SupervisorFirstName"::text, s."SupervisorLastName"::text
+           CASE WHEN s."Active" THEN 'Yes' ELSE 'No' END, s."SupervisorFirstName", s."SupervisorLastName"
     FROM "tlkpSpecialist" s LEFT JOIN "tblAgency" a ON a."AgencyID" = s."AgencyID"
     WHERE coalesce("criDisplay", 0) = 2 OR s."Active" = (coalesce("criDisplay", 0) = 0)
     ORDER BY s."LastName", s."FirstName"
