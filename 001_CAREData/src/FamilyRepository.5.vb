@@ -193,15 +193,15 @@ Partial Public Class FamilyRepository
 #Region "Specialist"
 
     Public Function FamilySpecialist(FamilySpecialistsID As Integer) As FamilySpecialist
-        Return (From finc In Entities.FamilySpecialists
-                Where finc.ID = FamilySpecialistsID
-                Select finc).FirstOrDefault
+        Return (From fs In Entities.FamilySpecialists
+                Where fs.ID = FamilySpecialistsID
+                Select fs).FirstOrDefault
     End Function
 
     Public Function FamilySpecialists(FamilyID As Integer) As List(Of FamilySpecialist)
-        Return (From finc In Entities.FamilySpecialists.Include("Family").Include("Specialist")
-                Where finc.Family.ID = FamilyID
-                Select finc).ToList
+        Return (From fs In Entities.FamilySpecialists.Include("Family").Include("Specialist")
+                Where fs.Family.ID = FamilyID
+                Select fs).ToList
     End Function
 
 #End Region

@@ -8,7 +8,7 @@ Partial Public Class FamilyRepository
     Public Function FamilyPrimarySpecilaist(ByVal familyID As Integer) As Specialist
         ' Returns Nothing when no primary specialist is set. If several are flagged primary, which
         ' one comes back is not defined, because the query has no ordering.
-        Return Entities.FamilySpecialists.Include("Family").Include("Specialist").Where(Function(fs) fs.Family.ID = familyID AndAlso fs.PrimarySpecialist = True).Select(Function(finc) finc.Specialist).FirstOrDefault
+        Return Entities.FamilySpecialists.Include("Family").Include("Specialist").Where(Function(fs) fs.Family.ID = familyID AndAlso fs.PrimarySpecialist = True).Select(Function(fs) fs.Specialist).FirstOrDefault
     End Function
 
     ''' <summary> Assigns a specialist to a family.</summary>
@@ -64,7 +64,7 @@ Partial Public Class FamilyRepository
     Public Function PrimarySpecialist(ByVal FamilyID As Integer) As FamilySpecialist
         ' Follows the same rule as FamilyPrimarySpecilaist: Nothing when none is set, and an
         ' undefined pick among several.
-        Return Entities.FamilySpecialists.Where(Function(finc) finc.FamilyID = FamilyID AndAlso finc.PrimarySpecialist = True).Select(Function(finc) finc).FirstOrDefault
+        Return Entities.FamilySpecialists.Where(Function(fs) fs.FamilyID = FamilyID AndAlso fs.PrimarySpecialist = True).Select(Function(fs) fs).FirstOrDefault
     End Function
 
 #End Region

@@ -32,9 +32,9 @@ Public Class FamilySpecialistRepository
     ''' </summary>
     Public Overrides Function Find(id As Integer) As FamilySpecialist
         If SecurityValidations.HasViewRights(Me.CannotViewMessage) Then
-            Dim qry = (From finc In Me.Entities.FamilySpecialists.Include("Specialist")
-                       Where finc.ID = id
-                       Select finc).FirstOrDefault()
+            Dim qry = (From fs In Me.Entities.FamilySpecialists.Include("Specialist")
+                       Where fs.ID = id
+                       Select fs).FirstOrDefault()
 
             Return qry
         Else
@@ -49,9 +49,9 @@ Public Class FamilySpecialistRepository
     Public Overrides Function List(Optional ByVal familyID As Integer = 0) As System.Collections.Generic.List(Of FamilySpecialist)
 
         If Me.SecurityValidations.HasViewRights(Me.CannotViewMessage) Then
-            Dim qry = (From finc In Me.Entities.FamilySpecialists.Include("Family").Include("Specialist")
-                       Where finc.Family.ID = familyID And finc.Specialist.Active = -1
-                       Select finc).ToList
+            Dim qry = (From fs In Me.Entities.FamilySpecialists.Include("Family").Include("Specialist")
+                       Where fs.Family.ID = familyID And fs.Specialist.Active = -1
+                       Select fs).ToList
 
             Return qry
         Else
@@ -90,9 +90,9 @@ Public Class FamilySpecialistRepository
     ''' </summary>
     Public Function FindFamilySpecialist(ByVal FamilyID As Integer, ByVal SpecialistID As Integer, ByVal FamilySpecialistID As Integer) As FamilySpecialist
 
-        Dim qry = (From finc In Me.Entities.FamilySpecialists
-                   Where finc.FamilyID = FamilyID And finc.SpecialistID = SpecialistID And finc.ID <> FamilySpecialistID
-                   Select finc).FirstOrDefault()
+        Dim qry = (From fs In Me.Entities.FamilySpecialists
+                   Where fs.FamilyID = FamilyID And fs.SpecialistID = SpecialistID And fs.ID <> FamilySpecialistID
+                   Select fs).FirstOrDefault()
 
         Return qry
 
@@ -104,9 +104,9 @@ Public Class FamilySpecialistRepository
     ''' </summary>
     Public Function PrimarySpecialist(ByVal FamilyID As Integer) As Integer?
 
-        Dim qry = (From finc In Me.Entities.FamilySpecialists
-                   Where finc.FamilyID = FamilyID And finc.PrimarySpecialist = True
-                   Select finc).FirstOrDefault()
+        Dim qry = (From fs In Me.Entities.FamilySpecialists
+                   Where fs.FamilyID = FamilyID And fs.PrimarySpecialist = True
+                   Select fs).FirstOrDefault()
 
         Dim PrimarySpecialistID As Integer? = Nothing
 
@@ -148,9 +148,9 @@ Public Class FamilySpecialistRepository
 
     Public Function PrimSpecialistName(ByVal FamilyID As Integer) As String
 
-        Dim qry = (From finc In Me.Entities.FamilySpecialists.Include("Specialist")
-                   Where finc.FamilyID = FamilyID And finc.PrimarySpecialist = True
-                   Select finc).FirstOrDefault()
+        Dim qry = (From fs In Me.Entities.FamilySpecialists.Include("Specialist")
+                   Where fs.FamilyID = FamilyID And fs.PrimarySpecialist = True
+                   Select fs).FirstOrDefault()
 
         Dim PrimarySpecialistName As String = Nothing
 
