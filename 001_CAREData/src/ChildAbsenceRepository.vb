@@ -145,10 +145,10 @@ Public Class ChildAbsenceRepository
 
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
 
-            Return (From finc In Entities.ChildAbsences.Include("AbsenceType")
-                    Where finc.ChildID = childID And finc.AbsenceType.Inactive = False
-                    Select finc
-                    Order By finc.StartDate Descending).ToList
+            Return (From absence In Entities.ChildAbsences.Include("AbsenceType")
+                    Where absence.ChildID = childID And absence.AbsenceType.Inactive = False
+                    Select absence
+                    Order By absence.StartDate Descending).ToList
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
 
@@ -293,7 +293,7 @@ Public Class ChildAbsenceRepository
             Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
-        .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 2)
+        .Where(Function(absence) absence.ChildID = childID And CInt(absence.AbsenceTypeID) = 2)
 
 
             ' Each bound is applied only when the system option gives a date other than New Date.
@@ -332,7 +332,7 @@ Public Class ChildAbsenceRepository
             Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
-        .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 3)
+        .Where(Function(absence) absence.ChildID = childID And CInt(absence.AbsenceTypeID) = 3)
 
 
             If ProjectionStart <> New Date Then
@@ -366,7 +366,7 @@ Public Class ChildAbsenceRepository
             Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
-        .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 1)
+        .Where(Function(absence) absence.ChildID = childID And CInt(absence.AbsenceTypeID) = 1)
 
 
             If ProjectionStart <> New Date Then
@@ -400,7 +400,7 @@ Public Class ChildAbsenceRepository
             Dim ProjectionStop As Date = DefaultIfEmpty((New DatabaseUtilities(Entities.Connection).GetSystemOption("ProjectionStop")), Nothing)
 
             Dim query = Entities.ChildAbsences _
-        .Where(Function(finc) finc.ChildID = childID And CInt(finc.AbsenceTypeID) = 4)
+        .Where(Function(absence) absence.ChildID = childID And CInt(absence.AbsenceTypeID) = 4)
 
 
             If ProjectionStart <> New Date Then
@@ -429,9 +429,9 @@ Public Class ChildAbsenceRepository
     ''' </summary>
     Public Overrides Function Find(id As Integer) As ChildAbsence
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            Return (From finc In Entities.ChildAbsences.Include("AbsenceType")
-                    Where finc.ID = id
-                    Select finc).FirstOrDefault
+            Return (From absence In Entities.ChildAbsences.Include("AbsenceType")
+                    Where absence.ID = id
+                    Select absence).FirstOrDefault
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
 

@@ -51,9 +51,9 @@ Public Class ChildProgramRepository
     Public Overrides Function Find(id As Integer) As ChildProgram
         Dim queryResult As ChildProgram
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
-            queryResult = (From finc In Entities.ChildPrograms.Include("Program")
-                           Where finc.ID = id
-                           Select finc).FirstOrDefault
+            queryResult = (From childProgram In Entities.ChildPrograms.Include("Program")
+                           Where childProgram.ID = id
+                           Select childProgram).FirstOrDefault
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If

@@ -27,7 +27,7 @@ Public Class ChildProgramScheduleRepository_Old
 
             ' Including Program loads the related program with the detail in the same query, so
             ' reading it later needs no extra query.
-            Find = Entities.ScheduleDetails.Include("Program").Where(Function(finc) finc.ID = id).Select(Function(finc) finc).FirstOrDefault
+            Find = Entities.ScheduleDetails.Include("Program").Where(Function(detail) detail.ID = id).Select(Function(detail) detail).FirstOrDefault
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If

@@ -127,7 +127,7 @@ Public Class ChildSpecialNeedRepository
         Dim ListValue As List(Of ChildSpecialNeed)
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             ' Newest start date first. SpecialNeed is loaded eagerly with each entry.
-            ListValue = Entities.ChildSpecialNeeds.Include("SpecialNeed").Where(Function(finc) finc.ChildID = childID).Select(Function(finc) finc).OrderByDescending(Function(finc) finc.StartDate).ToList
+            ListValue = Entities.ChildSpecialNeeds.Include("SpecialNeed").Where(Function(specialNeed) specialNeed.ChildID = childID).Select(Function(specialNeed) specialNeed).OrderByDescending(Function(specialNeed) specialNeed.StartDate).ToList
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If
@@ -192,7 +192,7 @@ Public Class ChildSpecialNeedRepository
     Public Overrides Function Find(id As Integer) As ChildSpecialNeed
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             ' Returns Nothing when no entry has this ID.
-            Return Entities.ChildSpecialNeeds.Include("SpecialNeed").Include("Child").Where(Function(finc) finc.ID = id).Select(Function(finc) finc).FirstOrDefault
+            Return Entities.ChildSpecialNeeds.Include("SpecialNeed").Include("Child").Where(Function(specialNeed) specialNeed.ID = id).Select(Function(specialNeed) specialNeed).FirstOrDefault
         Else
             Throw New ModelValidationException(SecurityValidations.ErrorSummary)
         End If

@@ -27,7 +27,7 @@ Public Module Utilities
         Using maxContext As New CAREEntities
             Dim ds As New CAREDataRepository(maxContext, "noho")
             If fieldName = "SourceScheduleDetailDayID" Then
-                GetNextID = If(ds.Entities.ScheduleDetailDaysTemp.Select(Function(finc) CType(finc.SourceScheduleDetailDayID, Long?)).Max(), 0) + 1
+                GetNextID = If(ds.Entities.ScheduleDetailDaysTemp.Select(Function(day) CType(day.SourceScheduleDetailDayID, Long?)).Max(), 0) + 1
             End If
         End Using
     End Function
