@@ -76,8 +76,8 @@ Public Module Utilities
     Public Function CalculateFiscalYear(ByVal StartDate As DateTime, ByVal StopDate As DateTime) As DateTime
         Dim ProjectionStart As DateTime
         Dim RetDate
-        Using tveeEntity As New CAREEntities
-            Dim ds = New CAREDataRepository(tveeEntity, "noho")
+        Using context As New CAREEntities
+            Dim ds = New CAREDataRepository(context, "noho")
             Dim dbUtilities As New DatabaseUtilities(CType(ds.Entities.Connection, EntityConnection))
             ProjectionStart = CDate(DefaultIfEmpty(dbUtilities.GetSystemOption("ProjectionStart"), Date.MinValue))
         End Using
