@@ -307,7 +307,7 @@ Public Class ScheduleDetailTempRepository
 
     Public Function GetRMRDescription(ScheduleID As Integer)
         Dim providerID As Integer = GetProviderID(ScheduleID)
-        Dim til As Provider = (From e In Entities.Providers Where e.ID = providerID).FirstOrDefault
+        Dim provider As Provider = (From e In Entities.Providers Where e.ID = providerID).FirstOrDefault
         Dim rmrList As New List(Of RMRDescription)
         Dim rmr As RMRDescription
 
@@ -322,7 +322,7 @@ Public Class ScheduleDetailTempRepository
                 If Not program.UseProviderRMR Then
                     rmr = (From e In Entities.RMRDescriptions Where e.ID = program.RMRDescriptionID).FirstOrDefault
                 Else
-                    rmr = (From e In Entities.RMRDescriptions Where e.ID = til.RMRDescriptionID).FirstOrDefault
+                    rmr = (From e In Entities.RMRDescriptions Where e.ID = provider.RMRDescriptionID).FirstOrDefault
                 End If
                 ' FirstOrDefault may return Nothing, and a Nothing entry is still added to the
                 ' list.
@@ -338,7 +338,7 @@ Public Class ScheduleDetailTempRepository
                     If program IsNot Nothing And Not program.UseProviderRMR Then
                         rmr = (From e In Entities.RMRDescriptions Where e.ID = program.RMRDescriptionID).FirstOrDefault
                     Else
-                        rmr = (From e In Entities.RMRDescriptions Where e.ID = til.RMRDescriptionID).FirstOrDefault
+                        rmr = (From e In Entities.RMRDescriptions Where e.ID = provider.RMRDescriptionID).FirstOrDefault
                     End If
                     rmrList.Add(rmr)
                 End If
