@@ -255,9 +255,9 @@ Public Class AttendanceHistoryRepository
 				End If
 
 			Next
-			For Each ant As AttendanceHistoryDisplay In result
-				Dim ObjtList = CAREDataRepository._8501QueueRepository.ListByChildAttendance(ant.Attendance.ChildID, AttendanceDate)
-				ant.Attendance.IsLockedBy8501 = If(ObjtList.Count > 0, 1, 0)
+			For Each display As AttendanceHistoryDisplay In result
+				Dim ObjtList = CAREDataRepository._8501QueueRepository.ListByChildAttendance(display.Attendance.ChildID, AttendanceDate)
+				display.Attendance.IsLockedBy8501 = If(ObjtList.Count > 0, 1, 0)
 			Next
 			Return result
 
