@@ -416,22 +416,22 @@ Public Class ValidateRMR
 
 
         'Load collection with multipliers that apply to provider type and code
-        Dim intr As IQueryable(Of RMRMultiplier)
+        Dim multipliers As IQueryable(Of RMRMultiplier)
 
         ' Only multiplier rows dated at the latest effective date on or before dteEffectiveDate
         ' are kept, across all codes. If no row has such a date, dteMaxEffDate is Nothing, nothing
         ' matches, and the result falls back to 1.
-        intr = _CAREDataRepository.Entities.RMRMultipliers.Where(Function(mult) strCode.Contains(mult.Code))
-        intr = intr.Where(Function(mult) mult.EffectiveDate = dteMaxEffDate)
+        multipliers = _CAREDataRepository.Entities.RMRMultipliers.Where(Function(mult) strCode.Contains(mult.Code))
+        multipliers = multipliers.Where(Function(mult) mult.EffectiveDate = dteMaxEffDate)
         If booExempt Then
-            intr = intr.Where(Function(mult) mult.AppliesToExempt = True)
+            multipliers = multipliers.Where(Function(mult) mult.AppliesToExempt = True)
         Else
-            intr = intr.Where(Function(mult) mult.AppliesToNonExempt = True)
+            multipliers = multipliers.Where(Function(mult) mult.AppliesToNonExempt = True)
         End If
 
         'logic for evening weekend
         'Apply added care evening weekend changes
-        intr = intr.Where(Function(mult) Not strLevelOfCareCodes.Contains(mult.Code) Or
+        multipliers = multipliers.Where(Function(mult) Not strLevelOfCareCodes.Contains(mult.Code) Or
                      (strLevelOfCareCodes.Contains(mult.Code) And
                       ((mult.EveningWeekendFromRelation = 1 And
                         varEveningWeekendPercent > mult.EveningWeekendFromPercent) Or
@@ -448,10 +448,10 @@ Public Class ValidateRMR
         ' row's From/To band. Relation 1 is a strict bound and relation 2 is inclusive. For
         ' example, with From 0.25 (relation 2) and To 0.50 (relation 1), 0.25 qualifies and 0.50
         ' does not.
-        If intr.Count > 0 Then
+        If multipliers.Count > 0 Then
             ' The largest single multiplier wins; multipliers are not combined. For example, a
             ' special-need 1.20 and a weekend 1.10 give 1.20.
-            curMultiplier = intr.Max(Function(mult) mult.Multiplier)
+            curMultiplier = multipliers.Max(Function(mult) mult.Multiplier)
         End If
 
         ' If no code applies, the multiplier is 1, so the base rate passes through unchanged.
