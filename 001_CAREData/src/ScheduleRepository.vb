@@ -351,7 +351,7 @@ Public Class ScheduleRepository
                                                       ByVal temp As Boolean) As List(Of Decimal)
         ''' Get the schedule detail list
         Dim sqlParameters(3) As SqlClient.SqlParameter,
-            ops As DataSet,
+            ds As DataSet,
             retList As List(Of Decimal)
         sqlParameters(0) = New SqlClient.SqlParameter("@criScheduleID", scheduleID)
         sqlParameters(1) = New SqlClient.SqlParameter("@criWeeklyHoursRegular", weeklyHoursRegular)
@@ -359,12 +359,12 @@ Public Class ScheduleRepository
         sqlParameters(3) = New SqlClient.SqlParameter("@criTemp", temp)
 
         Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
-        ops = DatabaseUtilities.ExecuteProcedureReturnDataSet("sfrmSchedule_ValidateEveningWeekend",
+        ds = DatabaseUtilities.ExecuteProcedureReturnDataSet("sfrmSchedule_ValidateEveningWeekend",
                                                             sqlParameters)
         retList = New List(Of Decimal)
-        If ops.Tables(0).Rows.Count > 0 Then
-            retList.Add(ops.Tables(0).Rows(0).Item("EveningWeekendPercent"))
-            retList.Add(ops.Tables(0).Rows(1).Item("EveningWeekendPercent"))
+        If ds.Tables(0).Rows.Count > 0 Then
+            retList.Add(ds.Tables(0).Rows(0).Item("EveningWeekendPercent"))
+            retList.Add(ds.Tables(0).Rows(1).Item("EveningWeekendPercent"))
         End If
         Return retList
     End Function
@@ -380,9 +380,9 @@ Public Class ScheduleRepository
     End Function
     Public Function ChildrenSchedule(ByVal familyID As Integer, ByVal effectiveDate As Date?) As List(Of Schedule)
         Dim returnList As New List(Of Schedule)
-        Dim ops = (From e In Entities.Children
+        Dim children = (From e In Entities.Children
                      Where e.FamilyID = familyID).ToList
-        For Each f In ops
+        For Each f In children
             Dim childID = f.ID
             Dim scheds As IQueryable(Of Schedule) =
             (From s In Entities.Schedules
@@ -398,17 +398,17 @@ Public Class ScheduleRepository
 
     End Function
     Public Function ChildrenList(ByVal ScheduleId As Integer) As List(Of Child)
-        Dim ops As Schedule
-        Dim opx As Child
+        Dim schedule As Schedule
+        Dim child As Child
         Dim ChildId As Integer
         Dim FamilyId As Integer
 
         Dim ChildList As List(Of Child)
-        ops = Entities.Schedules.Where(Function(e) e.ID = ScheduleId).FirstOrDefault
-        ChildId = IIf(ops IsNot Nothing, ops.ChildID, 0)
+        schedule = Entities.Schedules.Where(Function(e) e.ID = ScheduleId).FirstOrDefault
+        ChildId = IIf(schedule IsNot Nothing, schedule.ChildID, 0)
 
-        opx = Entities.Children.Where(Function(e) e.ID = ChildId).FirstOrDefault
-        FamilyId = opx.FamilyID
+        child = Entities.Children.Where(Function(e) e.ID = ChildId).FirstOrDefault
+        FamilyId = child.FamilyID
 
         ChildList = (From e In Entities.Children
                      Where e.FamilyID = FamilyId).ToList
@@ -555,7 +555,7 @@ Public Class ScheduleRepository
         Return Not op Is Nothing
     End Function
     Public Function InvoiceList(ByVal ScheduleID As Integer) As List(Of ScheduleInvoiceItem)
-        Dim ops As List(Of ScheduleInvoiceItem)
+        Dim invoiceItems As List(Of ScheduleInvoiceItem)
         ''' Security check
         If SecurityValidations.
             CheckUserDataRestrictionRights(UserID,
@@ -569,14 +569,14 @@ Public Class ScheduleRepository
                                           DataRestriction.Provider,
                                           UserProviderID) _
               = True Then
-                ops = Entities.ScheduleInvoiceList(ScheduleID).ToList
+                invoiceItems = Entities.ScheduleInvoiceList(ScheduleID).ToList
             Else
                 Throw New ModelValidation.ModelValidationException("You do not have permission to add data for this provider.")
             End If
         Else
             Throw New ModelValidation.ModelValidationException("You do not have permission to add data for this family.")
         End If
-        Return ops
+        Return invoiceItems
     End Function
     Public Function MaxEnrollmentClassrrom(ByVal ClassroomID As Integer, ByVal ChildID As Integer) As Integer
         Return Entities.Schedule_MaxEnrollmentClassroom(ClassroomID, ChildID).FirstOrDefault
@@ -823,32 +823,32 @@ Public Class ScheduleRepository
     End Function
     Private Function CheckAgeBracket(ByVal ScheduleId As Integer) As String
         Dim opt As Integer
-        Dim opx As Schedule
-        Dim ops As ScheduleAgeBracketItem
+        Dim schedule As Schedule
+        Dim ageBracket As ScheduleAgeBracketItem
 
         Dim DatabaseUtilities As New DatabaseUtilities(Entities.Connection)
         opt = Utilities.DefaultIfEmpty(DatabaseUtilities.GetSystemOption("ScheduleAgeBracket"), 0)
-        opx = Entities.Schedules.FirstOrDefault(Function(e) e.ID = ScheduleId)
+        schedule = Entities.Schedules.FirstOrDefault(Function(e) e.ID = ScheduleId)
         CheckAgeBracket = Nothing
-        If opx IsNot Nothing Then
+        If schedule IsNot Nothing Then
             Dim ChildDob As DateTime
-            ChildDob = opx.ChildBirthDate
+            ChildDob = schedule.ChildBirthDate
             Dim ChildAgeNow As Decimal
             Dim ChildAgeAfter As Decimal
-            ChildAgeNow = Utilities.CalculateAge(ChildDob, IIf(IsNothing(opx.StartDate), Date.Today, opx.StartDate))
+            ChildAgeNow = Utilities.CalculateAge(ChildDob, IIf(IsNothing(schedule.StartDate), Date.Today, schedule.StartDate))
             ChildAgeAfter = 0
-            If opx.StopDate IsNot Nothing Then
-                ChildAgeAfter = Utilities.CalculateAge(ChildDob, opx.StopDate)
+            If schedule.StopDate IsNot Nothing Then
+                ChildAgeAfter = Utilities.CalculateAge(ChildDob, schedule.StopDate)
             End If
 
             If (opt = 1) Then
-                ops = Entities.ScheduleAgeBracket(ChildAgeNow, Utilities.ReplaceValue(ChildAgeAfter, 0, Nothing)).FirstOrDefault
+                ageBracket = Entities.ScheduleAgeBracket(ChildAgeNow, Utilities.ReplaceValue(ChildAgeAfter, 0, Nothing)).FirstOrDefault
 
-                If ops IsNot Nothing Then
-                    If DateAdd("yyyy", CInt(ops.MinAge), ChildDob) <= opx.StopDate Or IsNothing(opx.StopDate) Then
-                        CheckAgeBracket = "The child will turn age " & CInt(ops.MinAge)
+                If ageBracket IsNot Nothing Then
+                    If DateAdd("yyyy", CInt(ageBracket.MinAge), ChildDob) <= schedule.StopDate Or IsNothing(schedule.StopDate) Then
+                        CheckAgeBracket = "The child will turn age " & CInt(ageBracket.MinAge)
                         CheckAgeBracket = CheckAgeBracket & " on "
-                        CheckAgeBracket = CheckAgeBracket & DateAdd("yyyy", CInt(ops.MinAge), ChildDob)
+                        CheckAgeBracket = CheckAgeBracket & DateAdd("yyyy", CInt(ageBracket.MinAge), ChildDob)
                         CheckAgeBracket = CheckAgeBracket & "."
                         CheckAgeBracket = CheckAgeBracket & " This may require a rate change or termination from the program."
                         CheckAgeBracket = CheckAgeBracket & " You may want to change the schedule date(s) to reflect the rate"
@@ -1153,10 +1153,10 @@ Public Class ScheduleRepository
     ''' date and NOA type.
     ''' </summary>
     Public Function NOATemplateCount(ByVal ChildID As Integer, ByVal EffectiveDate As Date, ByVal NOACategoryCode As String) As Integer
-        Dim opx As Child
+        Dim child As Child
         Dim FamilyID As Integer
-        opx = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
-        FamilyID = If(opx Is Nothing, 0, opx.FamilyID)
+        child = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
+        FamilyID = If(child Is Nothing, 0, child.FamilyID)
 
         Return Entities.NOATemplateCount(FamilyID, EffectiveDate, NOACategoryCode).FirstOrDefault
 
@@ -1164,23 +1164,23 @@ Public Class ScheduleRepository
     Public Function NOATemplateID(ByVal ChildID As Integer,
                                   ByVal EffectiveDate As Date,
                                   ByVal NOACategoryCode As String) As Integer
-        Dim opx As Child
+        Dim child As Child
         Dim FamilyID As Integer
-        opx = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
-        FamilyID = If(opx Is Nothing, 0, opx.FamilyID)
+        child = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
+        FamilyID = If(child Is Nothing, 0, child.FamilyID)
 
         Return Entities.GetNOATemplateID(FamilyID, EffectiveDate, NOACategoryCode).FirstOrDefault
     End Function
     Public Function NOATemplateList(ByVal ChildID As Integer, ByVal EffectiveDate As Date, ByVal NOACategoryCode As String) As List(Of NOATemplateItem)
-        Dim opx As Child
+        Dim child As Child
         Dim FamilyID As Integer
-        opx = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
-        FamilyID = If(opx Is Nothing, 0, opx.FamilyID)
+        child = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
+        FamilyID = If(child Is Nothing, 0, child.FamilyID)
 
         Return Entities.NOATemplateList(FamilyID, EffectiveDate, NOACategoryCode).ToList
     End Function
     Public Function GenerateNOA(ByVal ChildID As Integer, ByVal EffectiveDate As Date, ByVal TemplateID As Integer) As FamilyNOA
-        Dim opx As Child
+        Dim child As Child
         Dim op As FamilyNOATemplate
         Dim ElectronicRecord As FamilyNOA
         Dim familyID As Integer
@@ -1192,8 +1192,8 @@ Public Class ScheduleRepository
             FamilyNOARepository = CAREDataRepository.FamilyNOARepository(0)
         End If
 
-        opx = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
-        familyID = If(opx Is Nothing, 0, opx.FamilyID)
+        child = Entities.Children.FirstOrDefault(Function(e) e.ID = ChildID)
+        familyID = If(child Is Nothing, 0, child.FamilyID)
         op = Entities.FamilyNOATemplates.FirstOrDefault(Function(e) e.ID = TemplateID)
         ElectronicRecord = FamilyNOARepository.[New]()
         defaultMethodOption = FamilyNOARepository.GetDefaultMethodOption()
