@@ -60,17 +60,17 @@ Public Class ChildProgramRepository
         Return queryResult
     End Function
     Public Overrides Function List(Optional childID As Integer = 0) As List(Of ChildProgram)
-        Dim people As List(Of ChildProgram)
+        Dim childPrograms As List(Of ChildProgram)
         If SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
             ' Only one child's programs are returned. The default childID of 0 matches only rows
             ' whose ChildID is 0.
-            people = (From e In Entities.ChildPrograms.Include("Program")
+            childPrograms = (From e In Entities.ChildPrograms.Include("Program")
                       Where e.ChildID = childID
                       Select e).ToList
         Else
             Throw New ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If
-        Return people
+        Return childPrograms
     End Function
     Public Overrides Function Update(record As ChildProgram) As ChildProgram
         SetFamilyDivisionID(record.ChildID)
