@@ -200,8 +200,8 @@ Public Class ProviderDocumentValidator
     Public Function Validate(ByRef entityToValidate As ProviderDocument) As Boolean Implements ICustomEntityValidator(Of ProviderDocument).Validate
         IsValid = True
         Me.ProviderDocument = entityToValidate
-        For Each revision As ValidationBase In Validations
-            If Not revision.Validate(Me.ProviderDocument) Then IsValid = False
+        For Each validation As ValidationBase In Validations
+            If Not validation.Validate(Me.ProviderDocument) Then IsValid = False
         Next
         Return IsValid
     End Function

@@ -77,8 +77,8 @@ Public Class ProviderGainValidator
     Public Function Validate(ByRef recordToValidate As ProviderGAIN) As Boolean Implements ICustomEntityValidator(Of ProviderGAIN).Validate
         IsValid = True
         entityRecord = recordToValidate
-        For Each revision As ValidationBase In Validations
-            If Not revision.Validate(entityRecord) Then IsValid = False
+        For Each validation As ValidationBase In Validations
+            If Not validation.Validate(entityRecord) Then IsValid = False
         Next
         Return IsValid
     End Function
