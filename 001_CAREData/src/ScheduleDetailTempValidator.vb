@@ -68,7 +68,7 @@ Public Class ScheduleDetailTempValidator
         End Function
 
         Public Function CheckChildProgram(ByRef record As Object) As Boolean
-            Dim supervised As Integer = CInt(repository.CAREDataRepository.GetSystemOption("ProgramSource").ToString())
+            Dim programSource As Integer = CInt(repository.CAREDataRepository.GetSystemOption("ProgramSource").ToString())
             Return True
         End Function
     End Class
