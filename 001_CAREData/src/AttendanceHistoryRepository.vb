@@ -355,15 +355,15 @@ Public Class AttendanceHistoryRepository
 	' attendance + certificatecare history
 	'
 	Public Function Clear(childID As Integer?, providerID As Integer?, startDate As Date?, stopDate As Date?) As Boolean
-		Dim messages As List(Of SqlClient.SqlParameter) = New List(Of SqlClient.SqlParameter)
-		messages.Add(New SqlClient.SqlParameter("@criChildID", childID))
-		messages.Add(New SqlClient.SqlParameter("@criProviderID", providerID))
-		messages.Add(New SqlClient.SqlParameter("@criStartDate", startDate))
-		messages.Add(New SqlClient.SqlParameter("@criStopDate", stopDate))
-		messages.Add(New SqlClient.SqlParameter("@criUserID", UserID))
+		Dim parameters As List(Of SqlClient.SqlParameter) = New List(Of SqlClient.SqlParameter)
+		parameters.Add(New SqlClient.SqlParameter("@criChildID", childID))
+		parameters.Add(New SqlClient.SqlParameter("@criProviderID", providerID))
+		parameters.Add(New SqlClient.SqlParameter("@criStartDate", startDate))
+		parameters.Add(New SqlClient.SqlParameter("@criStopDate", stopDate))
+		parameters.Add(New SqlClient.SqlParameter("@criUserID", UserID))
 
 		Dim dbASecurity = New DatabaseUtilities(CType(Entities.Connection, EntityConnection))
-		Return (dbASecurity.ExecuteProcedure("sdelAttendanceHistory", messages.ToArray) <> 0)
+		Return (dbASecurity.ExecuteProcedure("sdelAttendanceHistory", parameters.ToArray) <> 0)
 	End Function
 
 	Public Function ReturnDay(attendanceID As Integer) As AttendanceHistoryDisplay
