@@ -151,8 +151,8 @@ Public Class AttendanceEntryRepository
 
     Function ReturnSecurityRights(ChildID As Integer?, ProviderID As Integer?) As SecurityRight
         Dim objectRights As SecurityRight = SecurityRepository.FindObjectRights(ObjectName)
-        Dim family As Child = (From e In Entities.Children Where e.ID = ChildID).FirstOrDefault
-        UserFamilyID = If(family Is Nothing, 0, family.FamilyID)
+        Dim child As Child = (From e In Entities.Children Where e.ID = ChildID).FirstOrDefault
+        UserFamilyID = If(child Is Nothing, 0, child.FamilyID)
         UserProviderID = Utilities.DefaultIfEmpty(ProviderID, 0)
 
         If Not UserFamilyID = Nothing Then
