@@ -153,7 +153,7 @@ Public Class FamilyEmploymentRepository
 
     Public Function FamilyIndustries() As Generic.Dictionary(Of String, String)
 
-        Dim futureItems = (From ei In Entities.IndustryTypes
+        Dim industryTypes = (From ei In Entities.IndustryTypes
                            Select ei).ToList
         Dim items = New Generic.Dictionary(Of String, String)
         ' The Integer keys are converted to strings, so the blank entry has key "0" and comes
@@ -161,7 +161,7 @@ Public Class FamilyEmploymentRepository
         ' make the whole call fail.
         items.Add(0, "")
 
-        For Each item In futureItems
+        For Each item In industryTypes
             items.Add(item.ID, item.Name)
         Next
 
