@@ -85,16 +85,16 @@ Public Class ProviderContactRepository
     End Function
 
     ''' <summary>
-    ''' ProviderID must match an existing provider. Otherwise ChildType is Nothing and reading
+    ''' ProviderID must match an existing provider. Otherwise Provider is Nothing and reading
     ''' its Name throws.
     ''' </summary>
     Public Function ParentsList(ByVal ProviderID As Integer) As List(Of Object)
-        Dim ChildType As Provider = Entities.Providers.Where(Function(e) e.ID = ProviderID).FirstOrDefault
+        Dim Provider As Provider = Entities.Providers.Where(Function(e) e.ID = ProviderID).FirstOrDefault
 
         Dim ParentVals As New List(Of Object)
         ' The single entry always has ID 1. Only a name of exactly one space is replaced by
         ' the placeholder.
-        ParentVals.Add(New With {.ID = 1, .Name = If(ChildType.Name <> " ", ChildType.Name, "[Provider Name]")})
+        ParentVals.Add(New With {.ID = 1, .Name = If(Provider.Name <> " ", Provider.Name, "[Provider Name]")})
         Return ParentVals
     End Function
 
