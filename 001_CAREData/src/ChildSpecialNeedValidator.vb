@@ -71,33 +71,33 @@ Public Class ChildSpecialNeedValidator : Inherits ModelValidation.ValidatorBase
         End Function
 
         Public Function CheckDateLockedByFamily8501Lock(ByRef record As ChildSpecialNeed) As Boolean
-            Dim enrollment As ChildSpecialNeed = record
-            Dim childRlsp As Child
+            Dim specialNeed As ChildSpecialNeed = record
+            Dim child As Child
             Dim isRecordValid As Boolean = True
-            If enrollment IsNot Nothing Then
-                childRlsp = repository.CAREDataRepository.ChildRepository(0).Find(enrollment.ChildID)
-                Dim contextList As List(Of FENVARIO8501Queue) = repository.CAREDataRepository._8501QueueRepository().List(childRlsp.FamilyID)
-                If contextList.Count > 0 Then
-                    Dim lockDate As Date = contextList.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
+            If specialNeed IsNot Nothing Then
+                child = repository.CAREDataRepository.ChildRepository(0).Find(specialNeed.ChildID)
+                Dim locks As List(Of FENVARIO8501Queue) = repository.CAREDataRepository._8501QueueRepository().List(child.FamilyID)
+                If locks.Count > 0 Then
+                    Dim lockDate As Date = locks.Max(Function(e) e.EffectiveDate).GetValueOrDefault()
                     lockDate = Utilities.ReplaceValue(lockDate, Date.MinValue, Nothing)
                     Dim dbEntry As ChildSpecialNeed
-                    If enrollment.ID > 0 Then
-                        dbEntry = repository.Find(enrollment.ID)
+                    If specialNeed.ID > 0 Then
+                        dbEntry = repository.Find(specialNeed.ID)
                         Dim dtsource As DateTime? = If(CallerField = "StartDate", dbEntry.StartDate, dbEntry.StopDate)
-                        Dim lastWarmDateSourceBeforeLockDate As Boolean? = CallerField = "StopDate" And dtsource IsNot Nothing AndAlso dtsource < lockDate
-                        Dim firstWarmDateSourceEqualToLockDate As Boolean? = CallerField = "StartDate" And dtsource IsNot Nothing AndAlso dtsource <= lockDate
-                        If lastWarmDateSourceBeforeLockDate Or
-                            firstWarmDateSourceEqualToLockDate Then
+                        Dim lastDateSourceBeforeLockDate As Boolean? = CallerField = "StopDate" And dtsource IsNot Nothing AndAlso dtsource < lockDate
+                        Dim firstDateSourceEqualToLockDate As Boolean? = CallerField = "StartDate" And dtsource IsNot Nothing AndAlso dtsource <= lockDate
+                        If lastDateSourceBeforeLockDate Or
+                            firstDateSourceEqualToLockDate Then
                             isRecordValid = False
                             Me.Message = "This family's information has been locked as of " + lockDate.ToString.Replace("12:00:00 AM", "") + ". If you need to edit this information, please contact a system administrator to unlock the family's record."
                         End If
                     End If
 
-                    Dim certSource As DateTime? = If(CallerField = "StartDate", enrollment.StartDate, enrollment.StopDate)
-                    Dim lastWarmCertDateSourceBeforeLockDate As Boolean? = CallerField = "StopDate" And certSource IsNot Nothing AndAlso certSource < lockDate
-                    Dim firstWarmCertDateSourceEqualToLockDate As Boolean? = CallerField = "StartDate" And certSource IsNot Nothing AndAlso certSource <= lockDate
-                    If lastWarmCertDateSourceBeforeLockDate Or
-                        firstWarmCertDateSourceEqualToLockDate Then
+                    Dim certSource As DateTime? = If(CallerField = "StartDate", specialNeed.StartDate, specialNeed.StopDate)
+                    Dim lastCertDateSourceBeforeLockDate As Boolean? = CallerField = "StopDate" And certSource IsNot Nothing AndAlso certSource < lockDate
+                    Dim firstCertDateSourceEqualToLockDate As Boolean? = CallerField = "StartDate" And certSource IsNot Nothing AndAlso certSource <= lockDate
+                    If lastCertDateSourceBeforeLockDate Or
+                        firstCertDateSourceEqualToLockDate Then
                         isRecordValid = False
                         Me.Message = "This family's information has been locked as of " + lockDate.ToString.Replace("12:00:00 AM", "") + ". If you need to edit this information, please contact a system administrator to unlock the family's record."
                     End If
