@@ -161,12 +161,12 @@ Public Class ProviderRepository
         ' its own message.
         If Me.ProviderDeletionValidations.Validate(record) Then
             If Me.Securityvalidations.CheckUserDataRestrictionRights(Me.UserID, "Delete", 1, Me.UserProviderID) Then
-                Dim azureParam As New List(Of SqlParameter)
-                azureParam.Add(New SqlParameter("@criProviderID", record.ID))
+                Dim params As New List(Of SqlParameter)
+                params.Add(New SqlParameter("@criProviderID", record.ID))
                 Dim dbt As New DatabaseUtilities(Entities.Connection)
                 ' The garnishment pay-to procedure runs before the base delete, with the provider
                 ' ID as @criProviderID.
-                dbt.ExecuteProcedure("sdelProvider_ProviderGarnishmentPayTo", azureParam.ToArray())
+                dbt.ExecuteProcedure("sdelProvider_ProviderGarnishmentPayTo", params.ToArray())
                 Return MyBase.Delete(record)
             Else
                 Throw New ModelValidationException("You do not have permission to delete data for this provider.")
