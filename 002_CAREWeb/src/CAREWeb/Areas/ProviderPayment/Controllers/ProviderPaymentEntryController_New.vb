@@ -17,113 +17,110 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
     Partial Public Class ProviderPaymentEntryController
         Inherits SecureController
 
-        Partial Friend NotInheritable Class lx
+        Partial Friend NotInheritable Class IDMatch
             ''' <summary>
             ''' Kept as text and converted with CDbl on every call, so a non-numeric value makes
             ''' each predicate below throw InvalidCastException.
             ''' </summary>
-            Public bdj As String
+            Public ID As String
 
             ''' <summary>
             ''' IDs are compared as Double, so "12" and "12.0" both match ID 12.
             ''' </summary>
-            Friend Function bdl(ByVal p As Schedule) As Boolean
-                Return (p.ID = CDbl(bdj))
+            Friend Function IsSchedule(ByVal p As Schedule) As Boolean
+                Return (p.ID = CDbl(ID))
             End Function
 
-            Friend Function bdm(ByVal p As ScheduleDetail) As Boolean
-                Return (p.ID = CDbl(bdj))
+            Friend Function IsScheduleDetail(ByVal p As ScheduleDetail) As Boolean
+                Return (p.ID = CDbl(ID))
             End Function
 
-            Friend Function bdn(ByVal p As PaymentType) As Boolean
-                Return (p.ID = CDbl(bdj))
+            Friend Function IsPaymentType(ByVal p As PaymentType) As Boolean
+                Return (p.ID = CDbl(ID))
             End Function
 
-            Friend Function bdo(ByVal p As RateType) As Boolean
-                Return (p.ID = CDbl(bdj))
+            Friend Function IsRateType(ByVal p As RateType) As Boolean
+                Return (p.ID = CDbl(ID))
             End Function
 
-            Friend Function bdp(ByVal p As CareTime) As Boolean
-                Return (p.ID = CDbl(bdj))
+            Friend Function IsCareTime(ByVal p As CareTime) As Boolean
+                Return (p.ID = CDbl(ID))
             End Function
         End Class
-        Friend NotInheritable Class ly
-            Public bdq As String
-            Public bdr As User
+        Friend NotInheritable Class UserCheck
+            Public UserName As String
+            Public ValidatedUser As User
         End Class
-        Friend NotInheritable Class lz
-            Public bds As Integer?
-            Public bdt As Date?
-            Public bdu As Date?
+        Friend NotInheritable Class ChildPeriod
+            Public ChildID As Integer?
+            Public StartDate As Date?
+            Public StopDate As Date?
         End Class
 
-        Friend NotInheritable Class ma
-            Public bdv As Integer
-            Public bdw As Integer
+        Friend NotInheritable Class DetailAndAttendanceMatch
+            Public DetailID As Integer
+            Public AttendanceID As Integer
             ''' <summary>
             ''' And, not AndAlso, so both comparisons always run; True only when the detail ID
-            ''' equals bdv and the attendance ID equals bdw.
+            ''' equals DetailID and the attendance ID equals AttendanceID.
             ''' </summary>
-            Friend Function bdx(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
-                Return CBool(e.AttendanceHistoryDetailID = bdv And e.AttendanceID = bdw)
+            Friend Function IsItem(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
+                Return CBool(e.AttendanceHistoryDetailID = DetailID And e.AttendanceID = AttendanceID)
             End Function
         End Class
-        Friend NotInheritable Class mb
-            Public bdy As Integer
-            Public bdz As Integer
+        Friend NotInheritable Class IntegerPair
+            Public First As Integer
+            Public Second As Integer
         End Class
 
 
-        Friend NotInheritable Class mc
-            Public bea As Integer
+        Friend NotInheritable Class DisplayAttendanceMatch
+            Public AttendanceID As Integer
             ''' <summary>
             ''' e.TimeSheetEntryAttendance must not be Nothing or this throws
-            ''' NullReferenceException; the same holds for bei below.
+            ''' NullReferenceException; the same holds for NullableDisplayAttendanceMatch.IsDisplay below.
             ''' </summary>
-            Friend Function beb(ByVal e As AttendanceHistoryDisplay) As Boolean
-                Return CBool(e.TimeSheetEntryAttendance.AttendanceID = bea)
+            Friend Function IsDisplay(ByVal e As AttendanceHistoryDisplay) As Boolean
+                Return CBool(e.TimeSheetEntryAttendance.AttendanceID = AttendanceID)
             End Function
         End Class
 
-        Friend NotInheritable Class md
-            Public bec As Integer?
-            Public bed As Integer?
-            Friend Function bee(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
-                Return CBool(e.AttendanceID = bec And e.AttendanceHistoryDetailID = bed)
+        Friend NotInheritable Class AttendanceAndDetailMatch
+            Public AttendanceID As Integer?
+            Public DetailID As Integer?
+            Friend Function IsItem(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
+                Return CBool(e.AttendanceID = AttendanceID And e.AttendanceHistoryDetailID = DetailID)
             End Function
         End Class
 
-        ''' <summary>
-        ''' Brackets are needed because Me is a reserved word in Visual Basic.
-        ''' </summary>
-        Friend NotInheritable Class [me]
-            Public bef As Integer
-            Friend Function beg(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
-                Return CBool(e.AttendanceID = bef)
+        Friend NotInheritable Class AttendanceMatch
+            Public AttendanceID As Integer
+            Friend Function IsItem(ByVal e As TimeSheetEntry_subAttendance_Item) As Boolean
+                Return CBool(e.AttendanceID = AttendanceID)
             End Function
         End Class
-        Friend NotInheritable Class mf
-            Public beh As Integer?
-            Friend Function bei(ByVal e As AttendanceHistoryDisplay) As Boolean
-                Return (e.TimeSheetEntryAttendance.AttendanceID = beh)
+        Friend NotInheritable Class NullableDisplayAttendanceMatch
+            Public AttendanceID As Integer?
+            Friend Function IsDisplay(ByVal e As AttendanceHistoryDisplay) As Boolean
+                Return (e.TimeSheetEntryAttendance.AttendanceID = AttendanceID)
             End Function
         End Class
-        Friend NotInheritable Class mg
+        Friend NotInheritable Class WeekMatch
             ''' <summary>
-            ''' Copies bej from arg0; when arg0 is Nothing, bej stays Nothing.
+            ''' Copies WeekNumber from source; when source is Nothing, WeekNumber stays Nothing.
             ''' </summary>
-            Public Sub New(ByVal arg0 As mg)
-                If arg0 IsNot Nothing Then
-                    bej = arg0.bej
+            Public Sub New(ByVal source As WeekMatch)
+                If source IsNot Nothing Then
+                    WeekNumber = source.WeekNumber
                 End If
             End Sub
-            Public bej As Integer?
-            Friend Function bek(ByVal e As TimeSheetEntry_subAttendance_TotalEveningWeekend_Item) As Boolean
-                Return (e.WeekNum = bej)
+            Public WeekNumber As Integer?
+            Friend Function IsWeek(ByVal e As TimeSheetEntry_subAttendance_TotalEveningWeekend_Item) As Boolean
+                Return (e.WeekNum = WeekNumber)
             End Function
         End Class
-        Friend NotInheritable Class mh
-            Public bel As Integer
+        Friend NotInheritable Class IntegerHolder
+            Public Value As Integer
         End Class
     End Class
 
