@@ -61,9 +61,7 @@ Namespace Helpers
 
         Public Property NavigationController As String
             Get
-                Dim varBIZZY As Object
-                varBIZZY = _navigationController
-                Return varBIZZY
+                Return _navigationController
             End Get
             Set(ByVal value As String)
                 _navigationController = value
@@ -74,9 +72,7 @@ Namespace Helpers
 
         Public Property NavigationAction As String
             Get
-                Dim varBIZZY As Object
-                varBIZZY = _navigationAction
-                Return varBIZZY
+                Return _navigationAction
             End Get
             Set(ByVal value As String)
                 _navigationAction = value
@@ -87,9 +83,7 @@ Namespace Helpers
 
         Public Property NavigationRouteValues As Object
             Get
-                Dim varBIZZY As Object
-                varBIZZY = _navigationRouteValues
-                Return varBIZZY
+                Return _navigationRouteValues
             End Get
             Set(ByVal value As Object)
                 _navigationRouteValues = value
@@ -101,9 +95,7 @@ Namespace Helpers
 
         Public Property NavigationRangeSize As Integer
             Get
-                Dim varBIZZY As Integer
-                varBIZZY = _navigationRangeSize
-                Return varBIZZY
+                Return _navigationRangeSize
             End Get
             Set(ByVal value As Integer)
                 _navigationRangeSize = value
@@ -182,9 +174,7 @@ Namespace Helpers
 
         Public Property PageIndex As Integer
             Get
-                Dim varBIZZY As Integer
-                varBIZZY = _pageIndex
-                Return varBIZZY
+                Return _pageIndex
             End Get
             Set(ByVal value As Integer)
                 _pageIndex = value
@@ -195,9 +185,7 @@ Namespace Helpers
 
         Public Property PageSize As Integer
             Get
-                Dim varBIZZY As Integer
-                varBIZZY = _pageSize
-                Return varBIZZY
+                Return _pageSize
             End Get
             Set(ByVal value As Integer)
                 _pageSize = value
@@ -208,9 +196,7 @@ Namespace Helpers
 
         Public Property TotalCount As Integer
             Get
-                Dim varBIZZY As Integer
-                varBIZZY = _totalCount
-                Return varBIZZY
+                Return _totalCount
             End Get
             Set(ByVal value As Integer)
                 _totalCount = value
@@ -221,9 +207,7 @@ Namespace Helpers
 
         Public Property TotalPages As Integer
             Get
-                Dim varBIZZY As Integer
-                varBIZZY = _totalPages
-                Return varBIZZY
+                Return _totalPages
             End Get
             Set(ByVal value As Integer)
                 _totalPages = value
