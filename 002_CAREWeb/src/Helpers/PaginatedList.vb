@@ -108,10 +108,10 @@ Namespace Helpers
         ''' </summary>
         Public ReadOnly Property NavigationRangeEnd As Integer
             Get
-                Dim intBIZZY As Integer = Me.NavigationRangeStart
+                Dim intRangeStart As Integer = Me.NavigationRangeStart
 
-                If (intBIZZY + (Me.NavigationRangeSize - 1)) < Me.TotalPages Then
-                    Return (intBIZZY + (Me.NavigationRangeSize - 1))
+                If (intRangeStart + (Me.NavigationRangeSize - 1)) < Me.TotalPages Then
+                    Return (intRangeStart + (Me.NavigationRangeSize - 1))
                 Else
                     Return Me.TotalPages
                 End If
