@@ -290,12 +290,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         ''' changes the response.
         ''' </summary>
         Public Function ValidateAbsence(ByVal ID As Integer, ByVal ChildID As Integer, ByVal AbsenceTypeID As Integer, ByVal StartDate As System.Nullable(Of Date), ByVal StopDate As System.Nullable(Of Date)) As JsonResult
-            Dim tvBitwoIns As String = ChildAbsenceRepository.ValidateBestInterest(ID, ChildID, AbsenceTypeID, StartDate, StopDate)
+            Dim tvBestInterestIns As String = ChildAbsenceRepository.ValidateBestInterest(ID, ChildID, AbsenceTypeID, StartDate, StopDate)
             Dim tvUnexcusedIns As String = ChildAbsenceRepository.ValidateUnexcused(ID, ChildID, AbsenceTypeID, StartDate, StopDate)
             Dim MaxBestIntSysOpt = ChildAbsenceRepository.MaxBestInterestSysOpt
             Dim MaxUnexcusedDaysSysOpt = ChildAbsenceRepository.MaxUnexcusedDaysSysOpt
             Dim LimitBestIntSysOpt = ChildAbsenceRepository.LimitBestInterestOption
-            Return Json(New With {.IsValidBestInterest = tvBitwoIns, .IsValidUnexcusedDays = tvUnexcusedIns, .maxBestInterestOpt = MaxBestIntSysOpt, .maxUnexcusedDaysOpt = MaxUnexcusedDaysSysOpt, .limitBIOpt = LimitBestIntSysOpt}, JsonRequestBehavior.DenyGet)
+            Return Json(New With {.IsValidBestInterest = tvBestInterestIns, .IsValidUnexcusedDays = tvUnexcusedIns, .maxBestInterestOpt = MaxBestIntSysOpt, .maxUnexcusedDaysOpt = MaxUnexcusedDaysSysOpt, .limitBIOpt = LimitBestIntSysOpt}, JsonRequestBehavior.DenyGet)
         End Function
 
 
