@@ -221,12 +221,12 @@ Public Class SecureController
 
     End Sub
     Protected Sub MultipleLogins()
-        Dim bks As String = Session("Username")
+        Dim logonName As String = Session("Username")
         ' A VB string that is Nothing compares equal to "", so this also covers a missing session
         ' value.
-        If bks = "" Then bks = System.Web.HttpContext.Current.User.Identity.Name
+        If logonName = "" Then logonName = System.Web.HttpContext.Current.User.Identity.Name
 
-        Dim theUser As CAREData.User = _CAREContext.Users.FirstOrDefault(Function(e) e.Logon = bks)
+        Dim theUser As CAREData.User = _CAREContext.Users.FirstOrDefault(Function(e) e.Logon = logonName)
         'Check to see if user is already logged in
         Session("Multiple") = ""
         If Not theUser Is Nothing Then
