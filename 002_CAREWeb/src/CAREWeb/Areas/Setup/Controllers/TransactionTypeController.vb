@@ -44,15 +44,15 @@ Public Class TransactionTypeController
     ''' </summary>
     Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
-        Dim xyz As TransactionType = CType(entityRecord, TransactionType)
+        Dim entity As TransactionType = CType(entityRecord, TransactionType)
 
         PropertyList.Add("Name")
         PropertyList.Add("Code")
         PropertyList.Add("ShowInCashReceiptEntry")
 
 
-        If TryUpdateModel(xyz, PropertyList.ToArray(), form.ToValueProvider()) Then
-            Return xyz
+        If TryUpdateModel(entity, PropertyList.ToArray(), form.ToValueProvider()) Then
+            Return entity
         End If
         Return entityRecord
 
