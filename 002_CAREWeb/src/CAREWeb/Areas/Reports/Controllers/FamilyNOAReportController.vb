@@ -280,7 +280,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
       ''' later signature save.
       ''' </summary>
       Function DisplayReport(form As FormCollection) As ActionResult
-         Dim bfd As FamilyNOA = Nothing
+         Dim notice As FamilyNOA = Nothing
 
          Dim spanish As Boolean = False
          Dim armenian As Boolean = False
@@ -291,20 +291,20 @@ Namespace CAREWeb.Areas.Reports.Controllers
          ' comma-separated ID is used; for example, "12,12" finds notice 12.
          If form("ID") IsNot Nothing And CDec(form("ID")) > 0 Then
             Dim split = form("ID").Split(",")
-            bfd = FamilyNOARepository.Find(split(0))
+            notice = FamilyNOARepository.Find(split(0))
             NOAID = split(0)
          ElseIf form("NOAID") IsNot Nothing Then
-            bfd = FamilyNOARepository.Find(form("NOAID"))
+            notice = FamilyNOARepository.Find(form("NOAID"))
             NOAID = form("NOAID")
          ElseIf form("FamilyNOAID") IsNot Nothing Then
-            bfd = FamilyNOARepository.Find(form("FamilyNOAID"))
+            notice = FamilyNOARepository.Find(form("FamilyNOAID"))
             NOAID = form("FamilyNOAID")
          End If
 
-         If bfd IsNot Nothing Then
+         If notice IsNot Nothing Then
             ' The language is matched by name, ignoring case. Only Spanish and Armenian switch the
             ' layout; any other language, or no match, prints the English layout.
-            Dim NativeLanguage As NativeLanguage = CareDataRepository.Entities.NativeLanguages.FirstOrDefault(Function(e) CInt(e.ID) = bfd.DocumentLanguageID)
+            Dim NativeLanguage As NativeLanguage = CareDataRepository.Entities.NativeLanguages.FirstOrDefault(Function(e) CInt(e.ID) = notice.DocumentLanguageID)
 
             If NativeLanguage IsNot Nothing Then
                Select Case NativeLanguage.Name.ToLower
@@ -334,9 +334,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
          Dim subReportParameters As New List(Of SqlParameter)
 
-         ' From here on, bfd must have been found. It is dereferenced without a check here and in
+         ' From here on, notice must have been found. It is dereferenced without a check here and in
          ' the layout selection below. The ID, NOAID and FamilyNOAID paths each load it.
-         subReportParameters.Add(New SqlParameter("_FamilyFeeSchedule", CareDataRepository.FamilyIncomeFeeHistoryRepository(0).GetFamilyFeeSchedule(bfd.FamilyID, bfd.EffectiveDate)))
+         subReportParameters.Add(New SqlParameter("_FamilyFeeSchedule", CareDataRepository.FamilyIncomeFeeHistoryRepository(0).GetFamilyFeeSchedule(notice.FamilyID, notice.EffectiveDate)))
          subReportParameters.Add(New SqlClient.SqlParameter("_ShowFamilyFeeProjection", enableNOAFamilyFeeProjection))
          subReportParameters.Add(New SqlClient.SqlParameter("_ShowFamilyFeeProjection_ZALDEMEX", enableNOAFamilyFeeProjection_ZALDEMEX))
          ' Subreports receive only the Spanish flag; the Armenian choice reaches them only through
@@ -351,7 +351,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
             subReportParameters.Add(New SqlClient.SqlParameter("_FirstPageOnly", GetCheckboxValue(form("FirstPageOnly"))))
          End If
          subReportParameters.Add(New SqlClient.SqlParameter("_NOAFormatFRD", FormatFRD))
-         subReportParameters.Add(New SqlClient.SqlParameter("_ActionName", bfd.Action))
+         subReportParameters.Add(New SqlClient.SqlParameter("_ActionName", notice.Action))
 
          'FamilyNOA Types
          '1 ZENROVEX Alternative Payment
@@ -371,7 +371,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
          '7 TALREVAN Format (Default Staff)
          '8 TALREVAN DALLAFEN Format
 
-         Select Case bfd.FamilyNOATypeID
+         Select Case notice.FamilyNOATypeID
             Case 1 ' ZENROVEX Alternative Payment
 
                Select Case FormatZENROVEX
@@ -422,7 +422,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' Recertification, Denied, DelinquentFee, Change and InitialApproval. Moving
                      ' a block changes which letter prints. This format assigns a layout only when
                      ' at least one of these flags is set.
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Approval"
 
                         If spanish Then
@@ -431,7 +431,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_ZENROVEX_Default_Approval
                         End If
                      End If
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Change"
 
                         If spanish Then
@@ -440,7 +440,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_ZENROVEX_Default_Change
                         End If
                      End If
-                     If bfd.DelinquentFee Then
+                     If notice.DelinquentFee Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_DelinquentFee"
 
                         If spanish Then
@@ -449,7 +449,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_ZENROVEX_Default_DelinquentFees
                         End If
                      End If
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Denial"
 
                         If spanish Then
@@ -458,7 +458,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_ZENROVEX_Default_Denial
                         End If
                      End If
-                     If bfd.Recertification Then
+                     If notice.Recertification Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Recertification"
 
                         If spanish Then
@@ -467,7 +467,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_ZENROVEX_Default_Recertification
                         End If
                      End If
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Termination"
 
                         If spanish Then
@@ -487,7 +487,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' Terminated down to InitialApproval, Denied and Change. Only the listed
                      ' flags select a layout; for example, Determination alone selects nothing
                      ' here.
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST114"
 
                         If spanish Then
@@ -498,7 +498,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST114
                         End If
                      End If
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST111"
 
                         If spanish Then
@@ -509,7 +509,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST111
                         End If
                      End If
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST112"
 
                         If spanish Then
@@ -520,7 +520,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST112
                         End If
                      End If
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST113"
 
                         If spanish Then
@@ -531,7 +531,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST113
                         End If
                      End If
-                     If bfd.ReqRcpt Then
+                     If notice.ReqRcpt Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110"
 
                         If spanish Then
@@ -542,7 +542,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110
                         End If
                      End If
-                     If bfd.ReqChange Then
+                     If notice.ReqChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110B"
 
                         If spanish Then
@@ -553,7 +553,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
                         End If
                      End If
-                     If bfd.Checklist Then
+                     If notice.Checklist Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110A"
 
                         If spanish Then
@@ -564,7 +564,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110A
                         End If
                      End If
-                     If bfd.PaymentChange Then
+                     If notice.PaymentChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST115"
 
                         If spanish Then
@@ -575,7 +575,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST115
                         End If
                      End If
-                     If bfd.Referral Then
+                     If notice.Referral Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST109"
 
                         If spanish Then
@@ -589,7 +589,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' Ineligibility is checked last, so it overrides every other flag set on the
                      ' same notice. It is the only letter here whose Spanish version uses its own
                      ' procedure; the other letters share one procedure across languages.
-                     If bfd.Ineligibility Then
+                     If notice.Ineligibility Then
                         If spanish Then
                            Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST116_Spanish"
                            Report = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST116
@@ -607,7 +607,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' chosen by Determination rather than ReqRcpt, and ReqChange and Checklist
                      ' are not read. Only the Ineligibility block checks armenian, so every other
                      ' ELRATIA letter prints in English for an Armenian document.
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST114"
 
                         If spanish Then
@@ -616,7 +616,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST114
                         End If
                      End If
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST111"
 
                         If spanish Then
@@ -625,7 +625,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST111
                         End If
                      End If
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST112"
 
                         If spanish Then
@@ -634,7 +634,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST112
                         End If
                      End If
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST113"
 
                         If spanish Then
@@ -644,7 +644,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         End If
                      End If
 
-                     If bfd.Determination Then
+                     If notice.Determination Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST110"
 
                         If spanish Then
@@ -653,7 +653,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST110
                         End If
                      End If
-                     If bfd.PaymentChange Then
+                     If notice.PaymentChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST115"
 
                         If spanish Then
@@ -662,7 +662,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST115
                         End If
                      End If
-                     If bfd.Referral Then
+                     If notice.Referral Then
                         Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST109"
 
                         If spanish Then
@@ -671,7 +671,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST109
                         End If
                      End If
-                     If bfd.Ineligibility Then
+                     If notice.Ineligibility Then
                         If spanish Then
                            Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST116_Spanish"
                            Report = New FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST116
@@ -692,7 +692,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' Separate Ifs, last match wins. An Ineligibility notice for an Armenian
                      ' document borrows the TALREVAN Armenian layout and procedure, because this
                      ' format has no Armenian layout of its own.
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_ST114"
 
                         If spanish Then
@@ -701,7 +701,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST114
                         End If
                      End If
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_DALLAFEN_Default_ST111"
 
                         If spanish Then
@@ -710,7 +710,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST111
                         End If
                      End If
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_ST112"
 
                         If spanish Then
@@ -719,7 +719,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST112
                         End If
                      End If
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_DALLAFEN_Default_ST113"
 
                         If spanish Then
@@ -728,7 +728,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST113
                         End If
                      End If
-                     If bfd.Determination Then
+                     If notice.Determination Then
                         If spanish Then
                            Report = New FamilyNOAReport_DALLAFEN_DefaultSpanish_ST110
                         Else
@@ -736,7 +736,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         End If
                         Me.StoredProcedureName = "srptFamilyNOA_ST110"
                      End If
-                     If bfd.PaymentChange Then
+                     If notice.PaymentChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_ST115"
 
                         If spanish Then
@@ -745,7 +745,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST115
                         End If
                      End If
-                     If bfd.Referral Then
+                     If notice.Referral Then
                         Me.StoredProcedureName = "srptFamilyNOA_ST109"
 
                         If spanish Then
@@ -754,7 +754,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_Default_ST109
                         End If
                      End If
-                     If bfd.Ineligibility Then
+                     If notice.Ineligibility Then
                         If spanish Then
                            Me.StoredProcedureName = "srptFamilyNOA_ST116_Spanish"
                            Report = New FamilyNOAReport_DALLAFEN_DefaultSpanish_ST116
@@ -772,7 +772,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      ' This format reuses the TALREVAN procedures and layouts for every flag
                      ' except InitialApproval, which has its own ST112. That ST112 has no Armenian
                      ' layout. Flags are separate Ifs, so the last match wins.
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST114"
 
                         If spanish Then
@@ -783,7 +783,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST114
                         End If
                      End If
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST111"
 
                         If spanish Then
@@ -794,7 +794,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST111
                         End If
                      End If
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_VALSATRO_ST112"
 
                         If spanish Then
@@ -803,7 +803,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_VALSATRO_ST112
                         End If
                      End If
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST113"
 
                         If spanish Then
@@ -814,7 +814,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST113
                         End If
                      End If
-                     If bfd.ReqRcpt Then
+                     If notice.ReqRcpt Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110"
 
                         If spanish Then
@@ -825,7 +825,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110
                         End If
                      End If
-                     If bfd.ReqChange Then
+                     If notice.ReqChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110B"
 
                         If spanish Then
@@ -836,7 +836,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110B
                         End If
                      End If
-                     If bfd.Checklist Then
+                     If notice.Checklist Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST110A"
 
                         If spanish Then
@@ -847,7 +847,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST110A
                         End If
                      End If
-                     If bfd.PaymentChange Then
+                     If notice.PaymentChange Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST115"
 
                         If spanish Then
@@ -858,7 +858,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST115
                         End If
                      End If
-                     If bfd.Referral Then
+                     If notice.Referral Then
                         Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST109"
 
                         If spanish Then
@@ -869,7 +869,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                            Report = New FamilyNOAReport_DALLAFEN_TALREVAN_ST109
                         End If
                      End If
-                     If bfd.Ineligibility Then
+                     If notice.Ineligibility Then
                         If spanish Then
                            Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST116_Spanish"
                            Report = New FamilyNOAReport_DALLAFEN_TALREVANSpanish_ST116
@@ -979,7 +979,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                   Case 10
                      ' Same rule as under notice type 1: separate Ifs, with the last matching flag
                      ' deciding. Terminated takes precedence over every other flag.
-                     If bfd.InitialApproval Then
+                     If notice.InitialApproval Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Approval"
 
                         If spanish Then
@@ -989,7 +989,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         End If
                      End If
 
-                     If bfd.Change Then
+                     If notice.Change Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Change"
 
                         If spanish Then
@@ -1000,7 +1000,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
                      End If
 
-                     If bfd.DelinquentFee Then
+                     If notice.DelinquentFee Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_DelinquentFee"
 
                         If spanish Then
@@ -1010,7 +1010,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         End If
                      End If
 
-                     If bfd.Denied Then
+                     If notice.Denied Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Denial"
 
                         If spanish Then
@@ -1020,7 +1020,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                         End If
 
                      End If
-                     If bfd.Recertification Then
+                     If notice.Recertification Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Recertification"
 
                         If spanish Then
@@ -1031,7 +1031,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
                      End If
 
-                     If bfd.Terminated Then
+                     If notice.Terminated Then
                         Me.StoredProcedureName = "srptFamilyNOA_ZENROVEX_Default_Termination"
 
                         If spanish Then
