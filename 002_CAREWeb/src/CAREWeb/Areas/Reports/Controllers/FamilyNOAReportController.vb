@@ -328,9 +328,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
          Dim enableNOAFamilyFeeProjection = CareDataRepository.GetSystemOption("EnableNOAFamilyFeeProjection")
          Dim enableNOAFamilyFeeProjection_ZALDEMEX = CareDataRepository.GetSystemOption("EnableCDSSNOAFamilyFeeProjection")
 
-         Dim lh As New List(Of SqlParameter)
+         Dim reportParameters As New List(Of SqlParameter)
 
-         lh.Add(New SqlClient.SqlParameter("@criNOAID", DefaultIfEmpty(FixDataType(NOAID, 8), 0)))
+         reportParameters.Add(New SqlClient.SqlParameter("@criNOAID", DefaultIfEmpty(FixDataType(NOAID, 8), 0)))
 
          Dim subReportParameters As New List(Of SqlParameter)
 
@@ -895,7 +895,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                   Case 9  'ELRATIA
                      ' Only this notice type sends the language to the procedure; every other type
                      ' passes only @criNOAID.
-                     lh.Add(New SqlParameter("@criSpanish", spanish))
+                     reportParameters.Add(New SqlParameter("@criSpanish", spanish))
                      Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST106"
 
                      If spanish Then
@@ -905,7 +905,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      End If
 
                   Case 11  'VALSATRO
-                     lh.Add(New SqlParameter("@criSpanish", spanish))
+                     reportParameters.Add(New SqlParameter("@criSpanish", spanish))
                      Me.StoredProcedureName = "srptFamilyNOA_VALSATRO_ST106"
 
                      If spanish Then
@@ -915,7 +915,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      End If
 
                   Case Else
-                     lh.Add(New SqlParameter("@criSpanish", spanish))
+                     reportParameters.Add(New SqlParameter("@criSpanish", spanish))
                      Me.StoredProcedureName = "srptFamilyNOA_TALREVAN_ST106"
 
                      If spanish Then
@@ -1045,7 +1045,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
          Me.CriteriaData = form
 
-         Me.Parameters = lh.ToArray
+         Me.Parameters = reportParameters.ToArray
          Me.Timeout = 5600
 
          Me.AdditionalParameters = subReportParameters.ToArray
