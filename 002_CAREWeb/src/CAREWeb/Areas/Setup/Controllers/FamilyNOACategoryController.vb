@@ -42,14 +42,14 @@ Public Class FamilyNOACategoryController
     ''' </summary>
     Public Overrides Function BindModel(ByVal entityRecord As Object, ByVal form As FormCollection) As Object
 
-        Dim bfc As FamilyNOACategory = CType(entityRecord, FamilyNOACategory)
+        Dim entity As FamilyNOACategory = CType(entityRecord, FamilyNOACategory)
 
         PropertyList.Add("Name")
         PropertyList.Add("Code")
 
 
-        If TryUpdateModel(bfc, PropertyList.ToArray(), form.ToValueProvider()) Then
-            Return bfc
+        If TryUpdateModel(entity, PropertyList.ToArray(), form.ToValueProvider()) Then
+            Return entity
         End If
         Return entityRecord
 
