@@ -420,9 +420,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
         <HttpPost>
         Function SaveSignature(ByVal form As FormCollection) As JsonResult
             Dim certID = CInt(form("ReportID"))
-            Dim my = (From e In CareDataRepository.Entities.CertificateImages Where e.CertificateID = certID).FirstOrDefault
+            Dim existingImage = (From e In CareDataRepository.Entities.CertificateImages Where e.CertificateID = certID).FirstOrDefault
 
-            If my Is Nothing Then
+            If existingImage Is Nothing Then
                 'Adds new if existing record is not found
                 Dim toSave As New CareData.CertificateImage
                 toSave.CertificateID = certID
@@ -435,9 +435,9 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             Else
                 'Updates existing record
-                my.Image = form("Signature")
-                my.EntryUserID = CareDataRepository.UserID
-                my.EntryDate = DateTime.Now
+                existingImage.Image = form("Signature")
+                existingImage.EntryUserID = CareDataRepository.UserID
+                existingImage.EntryDate = DateTime.Now
                 CareDataRepository.Entities.SaveChanges()
             End If
             Return Json(New With {.result = "Success"}, JsonRequestBehavior.AllowGet)
