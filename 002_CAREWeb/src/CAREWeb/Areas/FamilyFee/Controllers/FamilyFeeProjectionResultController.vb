@@ -40,10 +40,10 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
         End Sub
 
         Public Overrides Function BindModel(entityRecord As Object, form As System.Web.Mvc.FormCollection) As Object
-            ' famansumptionResult is the same object as entityRecord, so both returns give the
+            ' projectionResult is the same object as entityRecord, so both returns give the
             ' same instance, possibly partly updated. Only the names in PropertyList are bound
             ' from the form.
-            Dim famansumptionResult = DirectCast(entityRecord, CAREData.FamilyFeeProjectionResult)
+            Dim projectionResult = DirectCast(entityRecord, CAREData.FamilyFeeProjectionResult)
             PropertyList.Add("CareTimeID")
             PropertyList.Add("RateTypeID")
             PropertyList.Add("Rate")
@@ -51,8 +51,8 @@ Namespace CAREWeb.Areas.FamilyFee.Controllers
             PropertyList.Add("Total")
 
 
-            If TryUpdateModel(famansumptionResult, PropertyList.ToArray(), form.ToValueProvider()) Then
-                Return famansumptionResult
+            If TryUpdateModel(projectionResult, PropertyList.ToArray(), form.ToValueProvider()) Then
+                Return projectionResult
             End If
             Return entityRecord
         End Function
