@@ -187,10 +187,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ' The compliance is saved first so its ID exists before the task rows that point
                 ' to it are added. The ticked task IDs come joined by commas; each must parse as an Integer task ID.
                 Dim selectedComplianceTask = FamilyComplianceData("AllowedFamilyCompliances").Split(","c)
-                For Each ust As Integer In selectedComplianceTask
+                For Each taskID As Integer In selectedComplianceTask
                     ' Each task's memo comes from a form field named by that task's ID, so task 7
                     ' reads its memo from the field "7".
-                    _CAREEntities.FamilyComplianceTasks.AddObject(New FamilyComplianceTask With {.FamilyComplianceID = _FamilyCompliance.ID, .ComplianceTaskID = ust, .Memo = FamilyComplianceData(ust.ToString)})
+                    _CAREEntities.FamilyComplianceTasks.AddObject(New FamilyComplianceTask With {.FamilyComplianceID = _FamilyCompliance.ID, .ComplianceTaskID = taskID, .Memo = FamilyComplianceData(taskID.ToString)})
                 Next
 
                 _CAREEntities.SaveChanges()
