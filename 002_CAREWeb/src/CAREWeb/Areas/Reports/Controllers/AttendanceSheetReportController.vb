@@ -380,17 +380,17 @@ default1:
             ' CDate throws on an empty or unparsable StartDate or StopDate before any count is
             ' run.
             Dim currentmonth As Date = CDate(form("StartDate"))
-            Dim entire As Date = CDate(form("StopDate"))
+            Dim rangeEnd As Date = CDate(form("StopDate"))
 
             ' Counts month by month. The range is cut at each month end, srptTimeSheet_Count runs
             ' once per piece, and the results are summed. StartDate 15 January and StopDate 10
             ' March give three calls: 15–31 January, 1–28 February in a non-leap year, and 1–10
             ' March. When StopDate is before StartDate the loop never runs and the count is 0.
-            While currentmonth <= entire
+            While currentmonth <= rangeEnd
                 Dim currentlastDay As Date = New DateTime(currentmonth.Year, currentmonth.Month, DateTime.DaysInMonth(currentmonth.Year, currentmonth.Month))
                 ' The last piece ends at StopDate, not at the month end, so days after StopDate
                 ' are never counted.
-                Dim currentEnd As Date = If(entire < currentlastDay, entire, currentlastDay)
+                Dim currentEnd As Date = If(rangeEnd < currentlastDay, rangeEnd, currentlastDay)
                 ' A new list is built for each piece because its dates differ. Reusing one list
                 ' would also stack the four Add calls below once more every month.
                 Dim params As List(Of SqlClient.SqlParameter) = SetCriteria(currentmonth, currentEnd, form)
