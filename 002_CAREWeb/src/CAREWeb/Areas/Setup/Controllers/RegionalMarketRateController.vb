@@ -97,10 +97,10 @@ Namespace CAREWeb.Areas.Setup.Controllers
                 If child IsNot Nothing Then
                     Dim bday = child.BirthDate
                     ' Age is measured at StartDate when given, otherwise at today.
-                    Dim Match = Utilities.CalculateAge(bday, IIf(IsNothing(StartDate), Date.Today, StartDate))
+                    Dim childAge = Utilities.CalculateAge(bday, IIf(IsNothing(StartDate), Date.Today, StartDate))
                     ' MinAge is inclusive and MaxAge exclusive, so an age equal to a bracket's
                     ' MaxAge falls into the next bracket. Age stays 0 when no bracket matches.
-                    Dim AgeBracket = CAREDataRepository.Entities.AgeBrackets.Where(Function(e) e.MinAge <= Match And e.MaxAge > Match).FirstOrDefault()
+                    Dim AgeBracket = CAREDataRepository.Entities.AgeBrackets.Where(Function(e) e.MinAge <= childAge And e.MaxAge > childAge).FirstOrDefault()
                     If AgeBracket IsNot Nothing Then
                         Age = AgeBracket.ID
                     End If
