@@ -230,8 +230,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
         <HttpPost()>
         Public Function DeleteDetail(ByVal id As Integer) As JsonResult
             Dim detail As FamilyServiceNeedScheduleDetail = FamilyServiceNeedScheduleRepository.FindDetail(id)
-            Dim section As Boolean = FamilyServiceNeedScheduleRepository.DeleteDetail(detail)
-            Return Json(New With {.result = section}, JsonRequestBehavior.AllowGet)
+            Dim deleted As Boolean = FamilyServiceNeedScheduleRepository.DeleteDetail(detail)
+            Return Json(New With {.result = deleted}, JsonRequestBehavior.AllowGet)
         End Function
         ''' <summary>
         ''' Update a schedule detail
