@@ -364,10 +364,10 @@ Namespace CAREWeb.Areas.Security.Controllers
 
             ' Remove rights
 
-            Dim deleteAdvisor As New DatabaseUtilities(CAREDataRepository.Entities.Connection)
+            Dim dbUtil As New DatabaseUtilities(CAREDataRepository.Entities.Connection)
             Dim CriGroup As New SqlParameter("criGroupName", rolename)
             If (From g In CAREDataRepository.Entities.Users Where g.Group.Name = rolename).Any = False Then
-                deleteAdvisor.ExecuteProcedure("sdelSecurityRights", CriGroup)
+                dbUtil.ExecuteProcedure("sdelSecurityRights", CriGroup)
 
                 ' Remove group
                 Dim grp = CAREDataRepository.Entities.Groups.First(Function(g) g.Name = rolename)
@@ -405,10 +405,10 @@ Namespace CAREWeb.Areas.Security.Controllers
 
         <HttpPost()> _
         Function CopyGroupRights(groupNameFrom As Integer, groupNameTo As Integer) As ActionResult
-            Dim deleteAdvisor As New DatabaseUtilities(CAREDataRepository.Entities.Connection)
+            Dim dbUtil As New DatabaseUtilities(CAREDataRepository.Entities.Connection)
             Dim FromGroup As New SqlParameter("intFromGroup", groupNameFrom)
             Dim ToGroup As New SqlParameter("intToGroup", groupNameTo)
-            deleteAdvisor.ExecuteProcedure("spCopyGroupRights", FromGroup, ToGroup)
+            dbUtil.ExecuteProcedure("spCopyGroupRights", FromGroup, ToGroup)
 
             Return Content(True)
         End Function
