@@ -24,19 +24,19 @@ Public Class MELRATIA9600ReportController
 		Try
 			CAREDataRepository.CheckSecurityRightsReport()
 			Dim applicationTypes As New Dictionary(Of Integer, String)
-			Dim examplePrint As New Dictionary(Of Integer, String)
+			Dim addressOptions As New Dictionary(Of Integer, String)
 			Dim sectionVII As New Dictionary(Of Integer, String)
 			applicationTypes.Add(0, "None")
 			applicationTypes.Add(1, "Initial")
 			applicationTypes.Add(2, "Recertification")
-			examplePrint.Add(1, "Main")
-			examplePrint.Add(2, "Mailing")
+			addressOptions.Add(1, "Main")
+			addressOptions.Add(2, "Mailing")
 			sectionVII.Add(0, "None")
 			sectionVII.Add(1, "Accepted")
 			sectionVII.Add(2, "Denied")
 			ViewData("ApplicationType") = New SelectList(applicationTypes.ToArray(), "Key", "Value", 1)
 
-			ViewData("FamilyAddress") = New SelectList(examplePrint.ToArray(), "Key", "Value", CAREDataRepository.GetSystemOption("MELRATIA9600FamilyAddress"))
+			ViewData("FamilyAddress") = New SelectList(addressOptions.ToArray(), "Key", "Value", CAREDataRepository.GetSystemOption("MELRATIA9600FamilyAddress"))
 			ViewData("SectionVIIEligibilityStatus") = New SelectList(sectionVII.ToArray(), "Key", "Value", 0)
 			ViewData("ReportName") = ObjectName
 			ViewData("ReportDisplayName") = "MELRATIA-9600"
