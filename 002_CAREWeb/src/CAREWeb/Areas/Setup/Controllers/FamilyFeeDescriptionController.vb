@@ -41,11 +41,11 @@ Namespace CAREWeb.Areas.Setup.Controllers
 
 #Region "Entity Binding"
         Public Overrides Function BindModel(entityRecord As Object, form As FormCollection) As Object
-            Dim teamRecord As CAREData.FamilyFeeDescription = CType(entityRecord, CAREData.FamilyFeeDescription)
+            Dim descriptionRecord As CAREData.FamilyFeeDescription = CType(entityRecord, CAREData.FamilyFeeDescription)
             PropertyList.Add("Name")
 
-            If TryUpdateModel(teamRecord, PropertyList.ToArray(), form.ToValueProvider()) Then
-                Return teamRecord
+            If TryUpdateModel(descriptionRecord, PropertyList.ToArray(), form.ToValueProvider()) Then
+                Return descriptionRecord
             End If
             Return entityRecord
         End Function
