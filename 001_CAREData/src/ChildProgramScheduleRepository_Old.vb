@@ -38,7 +38,7 @@ Public Class ChildProgramScheduleRepository_Old
         'Add any joins to support read projections 
         If SecurityValidations.HasViewRights(Me.CannotViewMessage) Then
             ' Each returned detail carries its Program, loaded the same way as in Find.
-            List = Entities.ScheduleDetails.Include("Program").Where(Function(e) e.ID = childID).Select(Function(e) e).ToList
+            List = Entities.ScheduleDetails.Include("Program").Where(Function(e) e.Schedule.ChildID = childID).Select(Function(e) e).ToList
         Else
             Throw New CAREData.ModelValidation.ModelValidationException(SecurityValidations.ErrorSummary)
         End If

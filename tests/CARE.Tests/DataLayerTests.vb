@@ -87,6 +87,14 @@ Public Class DataLayerTests
         Assert.Equal(0, utilities.ExecuteProcedure("spSetUserContextInfo", New SqlParameter("@criUserID", 1)))
         Assert.Equal(-1, utilities.ExecuteProcedure("spSetUserContextInfo", New SqlParameter("@criNoSuchParameter", 1)))
     End Sub
+
+    <Fact>
+    Public Sub OldChildProgramListGivesTheDetailsOfTheChildsSchedules()
+        Dim data As New AttendanceFeeData()
+        Using db As New CAREEntities
+            Assert.Equal(data.ProgramID, New ChildProgramScheduleRepository_Old(db, TestData.NewUser("ChildForm")).List(data.ChildID).Single().Program.ID)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Data the tests make for themselves.</summary>
