@@ -30,10 +30,12 @@ Public Class Family9600SignatureQueueRepository
 
     Public Overrides Function List(Optional ByVal familyID As Integer = Nothing) As List(Of MELRATIA9600)
         ' familyID goes straight to Family_lstELCD9600, so an omitted value passes 0.
-        Dim TempList = Entities.Family_lstELCD9600(familyID).ToList
-        Dim result = From l In TempList
+        Dim TempList = Entities.Family_lstELCD9600(familyID).Select(Function(r) r.C9600ReportID).ToList
+        Dim result = From l In Entities.MELRATIA9600
+                     Where TempList.Contains(l.ID)
+                     Order By l.EffectiveDate Descending
                      Select l
-        Return result
+        Return result.ToList
     End Function
     Public Function ListOf9600(Optional ByVal familyID As Integer = Nothing) As List(Of Family_lstELCD9600_Result)
         Dim TempList = Entities.Family_lstELCD9600(familyID).ToList

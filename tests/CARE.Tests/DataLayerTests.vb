@@ -95,6 +95,15 @@ Public Class DataLayerTests
             Assert.Equal(data.ProgramID, New ChildProgramScheduleRepository_Old(db, TestData.NewUser("ChildForm")).List(data.ChildID).Single().Program.ID)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub The9600QueueListsTheFamilysReports()
+        Dim data As New AttendanceFeeData()
+        Dim reportID = AttendanceFeeData.Scalar("INSERT INTO ""tbl9600Report"" (""FamilyID"") VALUES (@p0) RETURNING ""9600ReportID""", data.FamilyID)
+        Using db As New CAREEntities
+            Assert.Equal(reportID, New Family9600SignatureQueueRepository(db, TestData.NewUser(), data.FamilyID).List(data.FamilyID).Single().ID)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Data the tests make for themselves.</summary>
