@@ -555,7 +555,7 @@ Public Class UserRepository
         End If
     End Function
 
-    Public Function GetUserDivisions(userID As Integer) As System.Data.Entity.Core.Objects.ObjectSet(Of UserDivision)
+    Public Function GetUserDivisions(userID As Integer) As IQueryable(Of UserDivision)
         Try
             Dim divisions = Entities.UserDivisions.Where(Function(e) e.UserID = userID)
 

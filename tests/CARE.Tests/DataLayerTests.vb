@@ -104,6 +104,18 @@ Public Class DataLayerTests
             Assert.Equal(reportID, New Family9600SignatureQueueRepository(db, TestData.NewUser(), data.FamilyID).List(data.FamilyID).Single().ID)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub UserDivisionsReplacesTheUsersDivisions()
+        Using db As New CAREEntities
+            Dim logon = TestData.NewUser()
+            Dim user = db.Users.Single(Function(u) u.Logon = logon)
+            Dim repository As New UserRepository(db, logon)
+            repository.UserDivisions(user.ID, New List(Of Integer) From {1})
+            repository.UserDivisions(user.ID, New List(Of Integer) From {1})
+            Assert.Equal(1, db.UserDivisions.Where(Function(d) d.UserID = user.ID).ToList().Single().DivisionID)
+        End Using
+    End Sub
 End Class
 
 ''' <summary>Data the tests make for themselves.</summary>
