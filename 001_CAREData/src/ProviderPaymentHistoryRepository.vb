@@ -529,7 +529,7 @@ Public Class ProviderPaymentHistoryRepository
 
     End Function
 
-    Public Function DirectDepositExport(ByVal paramList As List(Of SqlParameter), Optional ByVal divisionParams As List(Of SqlParameter) = Nothing) As List(Of String)
+    Public Function DirectDepositExport(ByVal paramList As List(Of SqlParameter), ByVal divisionParams As List(Of SqlParameter)) As List(Of String)
 
         ' Direct deposit export is governed by view rights on VoucherHistory_PrintChecksForm, not
         ' by this repository's own rights. A refusal throws a plain Exception rather than
