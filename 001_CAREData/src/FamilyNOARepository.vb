@@ -628,7 +628,7 @@ Public Class FamilyNOARepository
     ''' Its edits reach the database only if it was loaded through this same context.
     ''' </summary>
     Public Function UpdateDALLAFEN_TALREVAN_ST106_InitialApproval(record As FamilyNOA_TALREVAN_ST106_InitialApproval) As FamilyNOA_TALREVAN_ST106_InitialApproval
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST106_InitialApproval(record.FamilyNOAID)
         Else
@@ -636,7 +636,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST106_Denied(record As FamilyNOA_TALREVAN_ST106_Denied) As FamilyNOA_TALREVAN_ST106_Denied
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST106_Denied(record.FamilyNOAID)
         Else
@@ -644,7 +644,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST106_Terminated(record As FamilyNOA_TALREVAN_ST106_Termination) As FamilyNOA_TALREVAN_ST106_Termination
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST106_Termination(record.FamilyNOAID)
         Else
@@ -653,7 +653,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_TALREVAN_ST109(record As FamilyNOA_DALLAFEN_TALREVAN_ST109) As FamilyNOA_DALLAFEN_TALREVAN_ST109
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST109(record.FamilyNOAID)
         Else
@@ -662,7 +662,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_TALREVAN_ST110(record As FamilyNOA_DALLAFEN_TALREVAN_ST110) As FamilyNOA_DALLAFEN_TALREVAN_ST110
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST110(record.FamilyNOAID)
         Else
@@ -671,7 +671,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_TALREVAN_ST110A(record As FamilyNOA_DALLAFEN_TALREVAN_ST110A) As FamilyNOA_DALLAFEN_TALREVAN_ST110A
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             ' The current user is stamped on the record before the save, which replaces any
             ' UserID the caller set.
             record.UserID = UserID
@@ -682,7 +682,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST110B(record As FamilyNOA_DALLAFEN_TALREVAN_ST110B) As FamilyNOA_DALLAFEN_TALREVAN_ST110B
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             ' Hyphens are stripped before saving, so "92501-1234" is stored as "925011234". A
             ' Nothing zip code stays Nothing.
             record.AgencyZipCode = If(record.AgencyZipCode IsNot Nothing, record.AgencyZipCode.Replace("-", ""), Nothing)
@@ -693,7 +693,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST111(record As FamilyNOA_DALLAFEN_TALREVAN_ST111) As FamilyNOA_DALLAFEN_TALREVAN_ST111
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST111(record.FamilyNOAID)
         Else
@@ -702,7 +702,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_TALREVAN_ST112(record As FamilyNOA_DALLAFEN_TALREVAN_ST112) As FamilyNOA_DALLAFEN_TALREVAN_ST112
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST112(record.FamilyNOAID)
         Else
@@ -711,7 +711,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_TALREVAN_ST113(record As FamilyNOA_DALLAFEN_TALREVAN_ST113) As FamilyNOA_DALLAFEN_TALREVAN_ST113
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST113(record.FamilyNOAID)
         Else
@@ -719,7 +719,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST114(record As FamilyNOA_DALLAFEN_TALREVAN_ST114) As FamilyNOA_DALLAFEN_TALREVAN_ST114
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST114(record.FamilyNOAID)
         Else
@@ -727,7 +727,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_TALREVAN_ST115(record As FamilyNOA_DALLAFEN_TALREVAN_ST115) As FamilyNOA_DALLAFEN_TALREVAN_ST115
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_TALREVAN_ST115(record.FamilyNOAID)
         Else
@@ -844,7 +844,7 @@ Public Class FamilyNOARepository
     ''' Its edits reach the database only if it was loaded through this same context.
     ''' </summary>
     Public Function UpdateDALLAFEN_ELRATIA_ST106_InitialApproval(record As FamilyNOA_ELRATIA_ST106_InitialApproval) As FamilyNOA_ELRATIA_ST106_InitialApproval
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST106_InitialApproval(record.FamilyNOAID)
         Else
@@ -852,7 +852,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_ELRATIA_ST106_Denied(record As FamilyNOA_ELRATIA_ST106_Denied) As FamilyNOA_ELRATIA_ST106_Denied
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST106_Denied(record.FamilyNOAID)
         Else
@@ -861,7 +861,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_ELRATIA_ST110(record As FamilyNOA_DALLAFEN_ELRATIA_ST110) As FamilyNOA_DALLAFEN_ELRATIA_ST110
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST110(record.FamilyNOAID)
         Else
@@ -869,7 +869,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_ELRATIA_ST111(record As FamilyNOA_DALLAFEN_ELRATIA_ST111) As FamilyNOA_DALLAFEN_ELRATIA_ST111
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST111(record.FamilyNOAID)
         Else
@@ -878,7 +878,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_ELRATIA_ST112(record As FamilyNOA_DALLAFEN_ELRATIA_ST112) As FamilyNOA_DALLAFEN_ELRATIA_ST112
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST112(record.FamilyNOAID)
         Else
@@ -887,7 +887,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_ELRATIA_ST113(record As FamilyNOA_DALLAFEN_ELRATIA_ST113) As FamilyNOA_DALLAFEN_ELRATIA_ST113
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST113(record.FamilyNOAID)
         Else
@@ -895,7 +895,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_ELRATIA_ST114(record As FamilyNOA_DALLAFEN_ELRATIA_ST114) As FamilyNOA_DALLAFEN_ELRATIA_ST114
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST114(record.FamilyNOAID)
         Else
@@ -903,7 +903,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_ELRATIA_ST115(record As FamilyNOA_DALLAFEN_ELRATIA_ST115) As FamilyNOA_DALLAFEN_ELRATIA_ST115
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_ELRATIA_ST115(record.FamilyNOAID)
         Else
@@ -962,7 +962,7 @@ Public Class FamilyNOARepository
     ''' Its edits reach the database only if it was loaded through this same context.
     ''' </summary>
     Public Function UpdateDALLAFEN_VALSATRO_ST106(record As FamilyNOA_VALSATRO_ST106) As FamilyNOA_VALSATRO_ST106
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_VALSATRO_ST106(record.FamilyNOAID)
         Else
@@ -970,7 +970,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_VALSATRO_ST106_Denied(record As FamilyNOA_VALSATRO_ST106_Denied) As FamilyNOA_VALSATRO_ST106_Denied
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_VALSATRO_ST106_Denied(record.FamilyNOAID)
         Else
@@ -978,7 +978,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_VALSATRO_ST106_Terminated(record As FamilyNOA_VALSATRO_ST106_Termination) As FamilyNOA_VALSATRO_ST106_Termination
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_VALSATRO_ST106_Termination(record.FamilyNOAID)
         Else
@@ -1040,7 +1040,7 @@ Public Class FamilyNOARepository
     End Function
 
     Public Function UpdateDALLAFEN_VALSATRO_ST112(record As FamilyNOA_VALSATRO_ST112) As FamilyNOA_VALSATRO_ST112
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_VALSATRO_ST112(record.FamilyNOAID)
         Else
@@ -1167,7 +1167,7 @@ Public Class FamilyNOARepository
     ''' Its edits reach the database only if it was loaded through this same context.
     ''' </summary>
     Public Function UpdateZENROVEX_Default_Approval(record As FamilyNOA_ZENROVEX_Default_Approval) As FamilyNOA_ZENROVEX_Default_Approval
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_Approval(record.FamilyNOAID)
         Else
@@ -1175,7 +1175,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateZENROVEX_Default_Change(record As FamilyNOA_ZENROVEX_Default_Change) As FamilyNOA_ZENROVEX_Default_Change
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_Change(record.FamilyNOAID)
         Else
@@ -1183,7 +1183,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateZENROVEX_Default_DelinquentFee(record As FamilyNOA_ZENROVEX_Default_DelinquentFee) As FamilyNOA_ZENROVEX_Default_DelinquentFee
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_DelinquentFee(record.FamilyNOAID)
         Else
@@ -1191,7 +1191,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateZENROVEX_Default_Denial(record As FamilyNOA_ZENROVEX_Default_Denial) As FamilyNOA_ZENROVEX_Default_Denial
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_Denial(record.FamilyNOAID)
         Else
@@ -1199,7 +1199,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateZENROVEX_Default_Recertification(record As FamilyNOA_ZENROVEX_Default_Recertification) As FamilyNOA_ZENROVEX_Default_Recertification
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_Recertification(record.FamilyNOAID)
         Else
@@ -1207,7 +1207,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateZENROVEX_Default_Termination(record As FamilyNOA_ZENROVEX_Default_Termination) As FamilyNOA_ZENROVEX_Default_Termination
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindZENROVEX_Default_Termination(record.FamilyNOAID)
         Else
@@ -1297,7 +1297,7 @@ Public Class FamilyNOARepository
     ''' Its edits reach the database only if it was loaded through this same context.
     ''' </summary>
     Public Function UpdateDALLAFEN_Default_ST110(record As FamilyNOA_DALLAFEN_Default_ST110) As FamilyNOA_DALLAFEN_Default_ST110
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST110(record.FamilyNOAID)
         Else
@@ -1305,7 +1305,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_Default_ST111(record As FamilyNOA_DALLAFEN_Default_ST111) As FamilyNOA_DALLAFEN_Default_ST111
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST111(record.FamilyNOAID)
         Else
@@ -1313,7 +1313,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_Default_ST112(record As FamilyNOA_DALLAFEN_Default_ST112) As FamilyNOA_DALLAFEN_Default_ST112
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST112(record.FamilyNOAID)
         Else
@@ -1321,7 +1321,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_Default_ST113(record As FamilyNOA_DALLAFEN_Default_ST113) As FamilyNOA_DALLAFEN_Default_ST113
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST113(record.FamilyNOAID)
         Else
@@ -1329,7 +1329,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_Default_ST114(record As FamilyNOA_DALLAFEN_Default_ST114) As FamilyNOA_DALLAFEN_Default_ST114
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST114(record.FamilyNOAID)
         Else
@@ -1337,7 +1337,7 @@ Public Class FamilyNOARepository
         End If
     End Function
     Public Function UpdateDALLAFEN_Default_ST115(record As FamilyNOA_DALLAFEN_Default_ST115) As FamilyNOA_DALLAFEN_Default_ST115
-        If SecurityValidations.HasAddRights(CannotAddMessage) Then
+        If SecurityValidations.HasEditRights(CannotEditMessage) Then
             SaveChanges()
             Return FindDALLAFEN_Default_ST115(record.FamilyNOAID)
         Else

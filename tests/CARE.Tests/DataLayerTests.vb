@@ -47,6 +47,18 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub FamilyNOAFormRecordsAreUpdatedOnEditRightsNotAddRights()
+        Dim addOnly = TestData.NewUser("FamilyNOAEditForm"), editOnly = TestData.NewUser("FamilyNOAEditForm")
+        TestData.Withhold(addOnly, "Edit")
+        TestData.Withhold(editOnly, "Add")
+        Dim record As New FamilyNOA_ZENROVEX_Default_Approval
+        Using db As New CAREEntities
+            Assert.Throws(Of ModelValidationException)(Function() New FamilyNOARepository(db, addOnly).UpdateZENROVEX_Default_Approval(record))
+            Assert.Null(New FamilyNOARepository(db, editOnly).UpdateZENROVEX_Default_Approval(record))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SchoolDistrictSearchReturnsTheComplexRowsOfItsFunctionImport()
         Dim logon = TestData.NewUser("SchoolDistrictForm")
         Dim name = "District " & TestData.UniqueText()
@@ -139,6 +151,16 @@ Friend Module TestData
         End Using
         Return logon
     End Function
+
+    ''' <summary>Takes one right ("View", "Add", "Edit" or "Delete") from a NewUser's group on all its objects.</summary>
+    Sub Withhold(logon As String, right As String)
+        Using db As New CAREEntities
+            For Each granted In db.SecurityRights.Where(Function(r) r.Group.Name = logon).ToList()
+                CallByName(granted, "Can" & right, CallType.Let, False)
+            Next
+            db.SaveChanges()
+        End Using
+    End Sub
 
     ''' <summary>The next number of a spGetNextID counter, the way CAREWeb's Utilities.GetNextID asks for it.</summary>
     Function NextID(fieldName As String) As Integer
