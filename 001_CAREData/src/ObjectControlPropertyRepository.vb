@@ -40,7 +40,7 @@ Public Class ObjectControlPropertyRepository
         End If
     End Function
     Overrides Function Delete(record As ObjectControlProperty) As Boolean
-        If SecurityValidations.HasAddRights(CannotAddMessage, 0) Then 'also used for edit
+        If SecurityValidations.HasDeleteRights(CannotDeleteMessage, 0) Then
             If ControlPropertyValidator.Validate(record) Then
                 Entities.DeleteObject(record)
                 SaveChanges()

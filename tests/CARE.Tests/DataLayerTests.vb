@@ -59,6 +59,17 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub CustomPropertyDeleteNeedsDeleteRights()
+        Dim logon = TestData.NewUser("SetupCustomPropertyForm")
+        TestData.Withhold(logon, "Delete")
+        Using db As New CAREEntities
+            Dim repository As New ObjectControlPropertyRepository(db, logon)
+            Dim refused = Assert.Throws(Of ModelValidationException)(Function() repository.Delete(New ObjectControlProperty))
+            Assert.Equal(repository.SecurityValidations.ErrorSummary, refused.Message)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SchoolDistrictSearchReturnsTheComplexRowsOfItsFunctionImport()
         Dim logon = TestData.NewUser("SchoolDistrictForm")
         Dim name = "District " & TestData.UniqueText()
