@@ -60,6 +60,10 @@ Public Class CCB18ReportHeaderRepository
 
     Public Overrides Function Edit(id As Integer) As CCB18ReportHeader
 
+        If Not SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
+
         Return Find(id)
 
     End Function
@@ -83,6 +87,10 @@ Public Class CCB18ReportHeaderRepository
 
     Overrides Function Update(ByVal record As CCB18ReportHeader) As CCB18ReportHeader
 
+        If Not SecurityValidations.HasEditRights(CannotEditMessage, 0) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
+
         Me.SaveChanges()
 
         Return Find(record.DivisionID)
@@ -90,6 +98,10 @@ Public Class CCB18ReportHeaderRepository
     End Function
 
     Overrides Function Find(ByVal id As Integer) As CCB18ReportHeader
+
+        If Not SecurityValidations.HasViewRights(CannotViewMessage, 0) Then
+            Throw New ModelValidationException(SecurityValidations.ErrorSummary)
+        End If
 
         Return Entities.CCB18ReportHeaders.Where(Function(c) c.DivisionID = id).FirstOrDefault()
 

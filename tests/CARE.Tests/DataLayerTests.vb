@@ -70,6 +70,18 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub CCB18ReportHeaderNeedsEditRightsToChangeAndViewRightsToRead()
+        Dim noEdit = TestData.NewUser("CCB18Report"), noView = TestData.NewUser("CCB18Report")
+        TestData.Withhold(noEdit, "Edit")
+        TestData.Withhold(noView, "View")
+        Using db As New CAREEntities
+            Assert.Throws(Of ModelValidationException)(Function() New CCB18ReportHeaderRepository(db, noEdit).Update(New CCB18ReportHeader With {.DivisionID = 1}))
+            Assert.Throws(Of ModelValidationException)(Function() New CCB18ReportHeaderRepository(db, noEdit).Edit(1))
+            Assert.Throws(Of ModelValidationException)(Function() New CCB18ReportHeaderRepository(db, noView).Find(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SchoolDistrictSearchReturnsTheComplexRowsOfItsFunctionImport()
         Dim logon = TestData.NewUser("SchoolDistrictForm")
         Dim name = "District " & TestData.UniqueText()
