@@ -108,7 +108,7 @@ Partial Public Class FamilyRepository
         Validators.Add(CustomPropertiesValidations)
 
         ChildSecurityValidations = New SecurityValidator(CAREDataRepository, "ChildForm", SecurityRepository.FindObjectRights("ChildForm"), "")
-        ContactInfoSecurityValidations = New SecurityValidator(CAREDataRepository, "FamilyDocumentForm", SecurityRepository.FindObjectRights("FamilyDocumentForm"), "")
+        ContactInfoSecurityValidations = New SecurityValidator(CAREDataRepository, "FamilyCommunicationForm", SecurityRepository.FindObjectRights("FamilyCommunicationForm"), "")
         DocumentsSecurityValidations = New SecurityValidator(CAREDataRepository, "FamilyDocumentForm", SecurityRepository.FindObjectRights("FamilyDocumentForm"), "")
         IncomeFeeSecurityValidations = New SecurityValidator(CAREDataRepository, "FamilyIncomeFeeForm", SecurityRepository.FindObjectRights("FamilyIncomeFeeForm"), "")
         Validators.Add(ChildSecurityValidations)

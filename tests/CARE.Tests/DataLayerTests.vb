@@ -82,6 +82,14 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub FamilyContactInformationIsReadOnTheContactFormsRights()
+        Using db As New CAREEntities
+            Assert.Empty(New FamilyRepository(db, TestData.NewUser("FamilyCommunicationForm")).FamilyContacts(0))
+            Assert.Throws(Of ModelValidationException)(Function() New FamilyRepository(db, TestData.NewUser("FamilyDocumentForm")).FamilyContacts(0))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SchoolDistrictSearchReturnsTheComplexRowsOfItsFunctionImport()
         Dim logon = TestData.NewUser("SchoolDistrictForm")
         Dim name = "District " & TestData.UniqueText()
