@@ -192,7 +192,7 @@ Public Class ScheduleComplianceRepository
         If SecurityValidations.HasAddRights(CannotAddMessage) Then
             If okToAdd Then
                 If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 0, UserFamilyID) Then
-                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", UserProviderID, 0) Then
+                    If SecurityValidations.CheckUserDataRestrictionRights(UserID, "Add", 1, UserProviderID) Then
                         If CustomPropertiesValidations.Validate(recordToAdd) Then
                             If PrimaryValidator.Validate(record) Then
                                 If Not submitFromAdd Then
