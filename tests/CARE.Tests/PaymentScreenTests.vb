@@ -66,6 +66,20 @@ Public Class PaymentScreenTests
         Assert.Contains("<td class=""units"">3.0000</td><td class=""total"">120.00</td>", Site.GetPage(Area & $"ProviderPaymentEntry/ShowDetail?childID={c.Child}&providerID={c.Provider}&startDate=10/1/2026&stopDate=10/31/2026"))
     End Sub
 
+    ''' <summary>Calculate tells a user whose restricted rights on the family leave out Edit so, and saves none of the notes typed with it.</summary>
+    <Fact>
+    Public Sub ProviderPaymentEntryCalculateSavesNoNotesForAUserWhoMayNotEdit()
+        Dim c = PaymentCase.Create()
+        Dim users As New UtilitiesScreenTests(Site)
+        Dim logon = users.NewUser(1, Nothing)
+        Dim userID = PaymentCase.Scalar($"SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = '{logon}'").ToString()
+        Site.Post("/Utilities/UserRestrictedRights/Create?parentId=" & userID, "UserID", userID, "ObjectTypeID", "0", "ObjectID", c.Family, "Notes", "restricted",
+                  "CanView", "true", "CanAdd", "false", "CanEdit", "false", "CanDelete", "false")
+        Dim calculated = Site.Fetch(users.SignIn(logon, "Passw0rd1"), Area & "ProviderPaymentEntry/CalculatePayment", $"View=1&ChildID={c.Child}&ProviderID={c.Provider}&{October}&PaymentSource=2&Notes=typed")
+        Assert.Contains("""isValidRights"":0", calculated)
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblTimeSheetResult"" WHERE ""ChildID"" = {c.Child} AND ""Notes"" = 'typed'")))
+    End Sub
+
     ''' <summary>The entry page's Clear form posts, empties the user's calculated lines and returns to the page's view.</summary>
     <Fact>
     Public Sub ProviderPaymentEntryClearEmptiesTheCalculatedLines()

@@ -125,8 +125,9 @@ Partial Public Class ProviderPaymentEntryController
         Dim validationErrors As String
         Dim warningMessage As String
         Dim valditionMessage As String
+        Dim ppRights = _PPRepository.ValidateRights(childID, providerID, "Edit")
 
-        If PaymentSource = 2 Then
+        If PaymentSource = 2 AndAlso ppRights = 1 Then
             _PPRepository.TempToPermTransfer(childID, providerID, startDate, stopDate)
         End If
 
@@ -137,9 +138,7 @@ Partial Public Class ProviderPaymentEntryController
 
         valditionMessage = _PPRepository.ValidateTimeSheetDates(childID, providerID, startDate, stopDate)
 
-        Dim ppRights = _PPRepository.ValidateRights(childID, providerID, "Edit")
-
-        If PaymentSource = 2 AndAlso
+        If PaymentSource = 2 AndAlso ppRights = 1 AndAlso
             ((Not FamilySpecialistNotes Is Nothing) Or (Not Notes Is Nothing)) Then
             _PPRepository.UpdateAttendanceNotes(childID, providerID, startDate, stopDate, Notes, FamilySpecialistNotes)
         End If
