@@ -314,6 +314,13 @@ Public Class ChildProviderScreenTests
             Assert.Equal(providerID, schedule.ProviderID)
             Assert.Equal(#1/1/2027#, schedule.StartDate.Value)
         End Using
+        ' Its copy opens in place and copies on the form's post (with the page's anti-forgery token); a plain GET copies nothing.
+        Dim copy = PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Schedule/Show/" & scheduleID), "CopyScheduleCriteria")
+        Dim dates = {"OldSchedStopDate", "03/31/2027", "NewStartDate", "04/01/2027", "Newstopdate", "06/30/2027"}
+        Site.GetPage($"/CaseManagement/Schedule/CopySchedule?ScheduleID={scheduleID}&NewProviderID={providerID}&NewChildID={childID}&" & SiteFixture.Form(dates))
+        Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchedule"" WHERE ""ChildID"" = @p0", childID)))
+        Assert.Contains("New schedule: ", PageCalls.CallForm(Site, copy, "Schedule/CopySchedule", dates))
+        Assert.Equal(2L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchedule"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
     ''' <summary>The schedule page opens the schedule search in place, which finds the schedule; it lists its provider's

@@ -878,7 +878,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             Return Json(New With {.result = returnCode}, JsonRequestBehavior.AllowGet)
         End Function
-        <HttpGet>
+        <HttpPost>
+        <ValidateAntiForgeryToken()>
         Function CopySchedule(ByVal ScheduleID As Integer, ByVal OldSchedStopDate As Date?, ByVal NewStartDate As Date?, ByVal Newstopdate As Date?, ByVal NewProviderID As Integer?, ByVal NewChildID As Integer?, ByVal NewClassroomID As Integer?) As ActionResult
             Dim returnView As ActionResult
 
