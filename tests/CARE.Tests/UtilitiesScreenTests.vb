@@ -49,9 +49,13 @@ Public Class UtilitiesScreenTests
         Assert.Contains(listed, Site.GetPage("/Security/Group/Groups"))
         Dim licence = Sql("SELECT ""Value"" FROM ""tblSystemSetup"" WHERE ""Field"" = 'LicenseNo'").ToString()
         Assert.Contains("The license has been successfully updated!", Site.Post("/Utilities/Security/UpdateLicense", "LicenseNo", licence))
-        Assert.Contains("<h2>Security</h2>", Site.GetPage("/Security/Group/Show?rolename=" & groupName))
+        Dim show = Site.GetPage("/Security/Group/Show?rolename=" & groupName)
+        Assert.Contains("<h2>Security</h2>", show)
         Dim right = Sql("SELECT ""SecurityID"" FROM ""tlnkSecurity"" WHERE ""GroupID"" = @p0 ORDER BY 1 LIMIT 1", groupID).ToString()
-        Assert.Equal("The update worked", Site.GetPage("/Security/Group/Update?checked=false&type=View&value=" & right))
+        ' The rights table's forms post (with the page's anti-forgery token); a plain GET changes nothing.
+        Assert.Equal("The update worked", CallForm(Site, show.Substring(show.IndexOf("<table id=""Permissions"">")), "Group/Update", "checked", "false", "type", "View", "value", right))
+        Assert.False(CBool(Sql("SELECT ""CanView"" FROM ""tlnkSecurity"" WHERE ""SecurityID"" = @p0", CInt(right))))
+        Site.GetPage("/Security/Group/Update?checked=true&type=View&value=" & right)
         Assert.False(CBool(Sql("SELECT ""CanView"" FROM ""tlnkSecurity"" WHERE ""SecurityID"" = @p0", CInt(right))))
     End Sub
 

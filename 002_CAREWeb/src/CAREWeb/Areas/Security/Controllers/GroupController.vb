@@ -71,11 +71,12 @@ Namespace CAREWeb.Areas.Security.Controllers
             Return Content(True)
         End Function
 
-        <HttpGet()> _
+        <HttpPost()> _
+        <ValidateAntiForgeryToken()> _
         Function Update(val As String) As ActionResult
-            Dim Grant As Boolean = Request.QueryString("checked")
-            Dim id As Integer = Request.QueryString("value")
-            Dim type As String = Request.QueryString("type")
+            Dim Grant As Boolean = Request.Form("checked")
+            Dim id As Integer = Request.Form("value")
+            Dim type As String = Request.Form("type")
 
             Using CAREDataRepository.Entities
                 Dim r As CAREData.SecurityRight = (From s In CAREDataRepository.Entities.SecurityRights
