@@ -4,7 +4,7 @@
     <% Dim allowed = CType(ViewData("AllowedUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList()
        Dim available = CType(ViewData("AvailableUserDivisions"), MultiSelectList).Items.Cast(Of CAREData.Division).ToList() %>
     <form data-call method="post" action="<%= Url.Action("UpdateDivisions", New With {.id = ViewData("userID")}) %>">
-        <% For Each f In {"divisionID", "GroupID", "Logon", "Password", "FirstName", "LastName"} %>
+        <% For Each f In {"divisionID", "GroupID", "Logon", "FirstName", "LastName"} %>
         <input type="hidden" name="<%= If(f = "divisionID", "DivisionID", f) %>" value="<%= Html.AttributeEncode(ViewData(f)) %>" />
         <% Next %>
         <select name="AllowedUserDivisions" multiple="multiple">

@@ -219,7 +219,7 @@ Public Class UserController
     End Function
 
     <HttpGet()> _
-    Function DivisionSelector(userID As Integer?, divisionID As Integer?, GroupID As Integer?, Logon As String, Password As String, FirstName As String, LastName As String) As ActionResult
+    Function DivisionSelector(userID As Integer?, divisionID As Integer?, GroupID As Integer?, Logon As String, FirstName As String, LastName As String) As ActionResult
         Dim allDivisions = CAREDataRepository.Divisions()
         Dim allowedDivisions = (From d In allDivisions
                             Join ud In Me.CAREDataRepository.Entities.UserDivisions
@@ -234,7 +234,6 @@ Public Class UserController
         ViewData("divisionID") = divisionID
         ViewData("GroupID") = GroupID
         ViewData("Logon") = Logon
-        ViewData("Password") = Password
         ViewData("FirstName") = FirstName
         ViewData("LastName") = LastName
 
