@@ -958,7 +958,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Return View(provider)
         End Function
 
-        <System.Web.Mvc.HttpGet()>
+        <System.Web.Mvc.HttpPost()>
         Public Function UpdatePassword(ByVal Password As String) As JsonResult
             Dim newPassword = ""
             If Len(Password) > 0 Then
