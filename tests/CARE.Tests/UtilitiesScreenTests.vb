@@ -554,8 +554,15 @@ Public Class UtilitiesScreenTests
         Dim familyID = NewFamily(Nothing, 1)
         Dim reportID = CInt(Sql("INSERT INTO ""tbl9600Report"" (""FamilyID"", ""EffectiveDate"") VALUES (@p0, '2026-12-01') RETURNING ""9600ReportID""", familyID))
         Assert.Contains("SignatureCriteriaForm/" & reportID, Site.GetPage("/Utilities/Family9600SignatureQueue"))
-        Assert.Contains("Success", Site.Post("/Utilities/Family9600SignatureQueue/SaveSignature", "ReportID", reportID.ToString(), "Signature", "signed"))
-        Assert.Equal("signed", Sql("SELECT ""Image"" FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" = @p0", reportID))
+        Dim sign = Site.GetPage("/Utilities/Family9600SignatureQueue/SignatureCriteriaForm/" & reportID)
+        Site.Post("/Utilities/Family9600SignatureQueue/SaveSignature", "ReportID", reportID.ToString(), "Signature", "without the page's token")
+        ' A family the user may not add to (a data restriction) is refused its signature.
+        Dim restricted = NewFamily(Nothing, 1)
+        Sql("INSERT INTO ""tlnkFamilySecurity"" (""UserID"", ""FamilyID"", ""CanView"", ""CanAdd"", ""CanEdit"", ""CanDelete"") SELECT ""UserID"", @p0, true, false, false, false FROM ""tlkpUser"" WHERE ""Logon"" = 'admin'", restricted)
+        Dim otherID = CInt(Sql("INSERT INTO ""tbl9600Report"" (""FamilyID"", ""EffectiveDate"") VALUES (@p0, '2026-12-01') RETURNING ""9600ReportID""", restricted))
+        Assert.Contains("Failure", CallForm(Site, sign, "SaveSignature", "ReportID", otherID.ToString(), "Signature", "restricted"))
+        Assert.Contains("Success", CallForm(Site, sign, "SaveSignature", "Signature", "signed"))
+        Assert.Equal("signed", Sql("SELECT string_agg(""Image"", ',') FROM ""tbl9600ReportImage"" WHERE ""9600ReportID"" IN (@p0, @p1)", reportID, otherID))
         Dim signedByStaff = "<td>(\w*)</td>\s*<td><a href=""[^""]*/SignatureCriteriaForm/" & reportID & """"
         Assert.Equal("True", Regex.Match(Site.GetPage("/Utilities/Family9600SignatureQueue"), signedByStaff).Groups(1).Value)
     End Sub

@@ -75,8 +75,11 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
         End Function
 
         <HttpPost()>
+        <ValidateAntiForgeryToken()>
         Function SaveSignature(form As FormCollection) As JsonResult
             Dim ReportID As Integer = form("ReportID")
+            Dim report = CAREDataRepository.Entities.MELRATIA9600.FirstOrDefault(Function(e) e.ID = ReportID)
+            If report Is Nothing OrElse Not Family9600SignatureQueueRepository.SecurityValidations.CheckUserDataRestrictionRights(CAREDataRepository.UserID, "Add", SecurityValidator.RestrictionType.Family, report.FamilyID) Then Return Json(New With {Key .Status = "Failure"})
             Dim _MELRATIA9600Image As New MELRATIA9600Image
             _MELRATIA9600Image.C9600ReportID = ReportID
             _MELRATIA9600Image.Image = form("Signature")
