@@ -155,7 +155,17 @@ Public Class AttendanceFeeScreenTests
                                   d.ChildID, d.ProviderID, AttendanceFeeData.MarchStart, AttendanceFeeData.MarchStop)
         Dim day = CInt(AttendanceFeeData.Scalar("SELECT min(""AttendanceHistoryID"") FROM ""tblAttendanceHistoryDetail"" WHERE ""AttendanceHistoryID"" IN " &
                                                 "(SELECT ""AttendanceHistoryID"" FROM ""tblAttendanceHistory"" WHERE ""ChildID"" = @p0)", d.ChildID))
-        Assert.Contains("""success"":true", Site.Post("/AttendanceTracking/AttendanceHistory/DeleteDaily?AttendanceID=" & day))
+        Dim daily = Site.GetPage($"/AttendanceTracking/AttendanceHistory/ShowDetail_Daily?ChildID={d.ChildID}&ProviderID={d.ProviderID}&AttendanceDate=" &
+                                 CDate(AttendanceFeeData.Scalar("SELECT ""AttendanceDate"" FROM ""tblAttendanceHistory"" WHERE ""AttendanceHistoryID"" = @p0", day)).ToString("MM/dd/yyyy"))
+        ' A plain link (GET) to the delete deletes nothing, nor does the day's Delete form while the family's records may not be
+        ' deleted (a data restriction); then the form does.
+        Site.GetPage("/AttendanceTracking/AttendanceHistory/DeleteDaily?AttendanceID=" & day)
+        AttendanceFeeData.Execute("INSERT INTO ""tlnkFamilySecurity"" (""UserID"", ""FamilyID"", ""CanView"", ""CanAdd"", ""CanEdit"", ""CanDelete"") " &
+                                  "SELECT ""UserID"", @p0, true, true, true, false FROM ""tlkpUser"" WHERE ""Logon"" = 'admin'", d.FamilyID)
+        Assert.Contains("""success"":false", PageCalls.CallForm(Site, daily, "DeleteDaily?AttendanceID=" & day))
+        Assert.Equal(1, Count("SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""AttendanceHistoryID"" = @p0", day))
+        AttendanceFeeData.Execute("DELETE FROM ""tlnkFamilySecurity"" WHERE ""FamilyID"" = @p0", d.FamilyID)
+        Assert.Contains("""success"":true", PageCalls.CallForm(Site, daily, "DeleteDaily?AttendanceID=" & day))
         Assert.Equal(0, Count("SELECT (SELECT count(*) FROM ""tblAttendanceHistory"" WHERE ""AttendanceHistoryID"" = @p0) + " &
                               "(SELECT count(*) FROM ""tblAttendanceHistoryDetail"" WHERE ""AttendanceHistoryID"" = @p0)", day))
     End Sub

@@ -20,7 +20,7 @@
         <td><%= Html.Encode(NameFor(ViewData("CareTimes"), att.CareTimeID)) %></td>
         <td><%= If(att.Breakfast, "B ", "") & If(att.Lunch, "L ", "") & If(att.Snack, "S ", "") & If(att.Dinner, "D", "") %></td>
         <td colspan="5"></td>
-        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>" data-checks='<%= Html.Encode(String.Format(lockCheck, """ChildID"":""=" & att.ChildID & """,", att.AttendanceDate.ToString("MM/dd/yyyy"))) %>'><input type="submit" value="Delete" /></form><% End If %></td>
+        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>" data-checks='<%= Html.Encode(String.Format(lockCheck, """ChildID"":""=" & att.ChildID & """,", att.AttendanceDate.ToString("MM/dd/yyyy"))) %>'><%= Html.AntiForgeryToken() %><input type="submit" value="Delete" /></form><% End If %></td>
     </tr>
     <% For Each det In a.AttendanceDetailList %>
     <tr class="line"><td colspan="6"></td>

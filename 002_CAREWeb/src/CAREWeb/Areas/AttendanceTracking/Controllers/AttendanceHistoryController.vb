@@ -222,8 +222,12 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
         End Function
 
 
+        <HttpPost()>
+        <ValidateAntiForgeryToken()>
         Function DeleteDaily(ByVal AttendanceID As Integer) As JsonResult
 
+            Dim attendance = _AttRepository.Find(AttendanceID)
+            If attendance Is Nothing OrElse Not _AttRepository.ReturnSecurityRights(attendance.ChildID, attendance.ProviderID, 1).CanDelete Then Return Json(New With {.success = False})
 
             _AttRepository.DeleteDaily(AttendanceID)
 
