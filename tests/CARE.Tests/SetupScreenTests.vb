@@ -248,7 +248,7 @@ Public Class SetupScreenTests
     End Sub
 
     ''' <summary>The holidays' page lists them by pages (HolidayListContent), its pager opening the next in place (HolidayListContentPage);
-    ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays).</summary>
+    ''' the selector's other year opens in place with its copy (HolidaySelectorDetail, CopyFedsHolidays); the copy to all providers is posted only.</summary>
     <Fact>
     Public Sub HolidaysAreListedByPages()
         Dim tag = TestData.UniqueText()
@@ -265,6 +265,8 @@ Public Class SetupScreenTests
         PageCalls.CallForm(Site, year, "CopyFedsHolidays")
         Assert.Equal(1L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpHoliday"" WHERE ""HolidayDate"" = '2031-12-25'")))
         AttendanceFeeData.Execute("DELETE FROM ""tlkpHoliday"" WHERE ""Holiday"" = @p0", tag)
+        ' The copy to all providers is the selector's posted form only: a plain link (GET) copies nothing.
+        Assert.DoesNotContain("""result"":0", Site.GetPage("/Setup/Holiday/CopyToAllProviders"))
     End Sub
 
     ''' <summary>A row added to an income scale of a date through its page's Add link, listed there in place.</summary>

@@ -7,6 +7,6 @@
         <label for="Year">Year</label> <input type="text" id="Year" name="Year" value="<%= ViewData("Year") %>" /> <input type="submit" value="Show" />
     </form>
     <% Html.RenderPartial("_HolidaySelectorDetail") %>
-    <form data-call method="post" action="<%= Url.Action("CopyToAllProviders") %>"><input type="submit" value="Copy holidays to all providers" /></form>
+    <form data-call method="post" action="<%= Url.Action("CopyToAllProviders") %>"><%= Html.AntiForgeryToken() %><input type="submit" value="Copy holidays to all providers" /></form>
     <% Html.RenderPartial("_BackLink") %>
 </asp:Content>

@@ -250,6 +250,8 @@ Public Class HolidayController
     ''' <summary>
     ''' Same contract as CopyFedsHolidays: result = 0 on return, and exceptions propagate.
     ''' </summary>
+    <HttpPost()>
+    <ValidateAntiForgeryToken()>
     Public Function CopyToAllProviders() As JsonResult
         HolidayRepository.CopyToAllProviders()
         Return Json(New With {
