@@ -269,7 +269,7 @@ Public Class SetupScreenTests
         Assert.DoesNotContain("""result"":0", Site.GetPage("/Setup/Holiday/CopyToAllProviders"))
     End Sub
 
-    ''' <summary>A row added to an income scale of a date through its page's Add link, listed there in place.</summary>
+    ''' <summary>A row added to an income scale of a date through its page's Add link, listed there in place, and copied to another date.</summary>
     <Fact>
     Public Sub EligibilityScaleOfADateIsAddedToAndListed()
         Dim list = Function() Site.GetPage("/Setup/FoodProgramEligibility/ListByEffectiveDate?EffectiveDate=07/01/2032&IsNew=false")
@@ -278,6 +278,13 @@ Public Class SetupScreenTests
         Dim status = AttendanceFeeData.Scalar("INSERT INTO ""tlkpFoodProgramEligibilityStatus"" (""FoodProgramEligibilityStatus"", ""FoodProgramEligibilityStatusCode"") VALUES ('Free', 'F') RETURNING ""FoodProgramEligibilityStatusID""")
         Site.Post(FormAction(add), "EffectiveDate", "07/01/2032", "FamilySize", "4", "IncomeStart", "1", "IncomeStop", "98765", "FoodProgramEligibilityStatusID", status.ToString())
         Assert.Contains("<td>98765.0000</td>", list())
+        ' The scale is copied to another date by the copy page's form; a plain link (GET) copies nothing.
+        Dim copied = Function() CInt(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tlkpFoodProgramEligibility"" WHERE ""EffectiveDate"" = '2033-07-01'"))
+        Dim before = copied()
+        Site.GetPage("/Setup/FoodProgramEligibility/CopyEligibilitySchedule?SourceDate=07/01/2032&DestinationDate=07/01/2033")
+        Assert.Equal(before, copied())
+        Assert.Contains("""success"":-1", PageCalls.CallForm(Site, Site.GetPage("/Setup/FoodProgramEligibility/CopyEligibilityCriteria?EffectiveDate=07/01/2032"), "CopyEligibilitySchedule", "DestinationDate", "07/01/2033"))
+        Assert.True(copied() > before)
     End Sub
 
     ''' <summary>The program search shows a typed ID's name (LookupName), and lists the programs of a display choice in place.</summary>

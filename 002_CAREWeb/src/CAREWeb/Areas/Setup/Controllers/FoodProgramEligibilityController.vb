@@ -163,6 +163,8 @@ Public Class FoodProgramEligibilityController
         Return View()
     End Function
 
+    <HttpPost()>
+    <ValidateAntiForgeryToken()>
     Function CopyEligibilitySchedule(SourceDate As DateTime, DestinationDate As DateTime) As JsonResult
 
         ' CopyEligibilitySchedule returning True is sent as -1 and False as 0, so callers must
