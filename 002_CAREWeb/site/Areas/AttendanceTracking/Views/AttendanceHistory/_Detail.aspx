@@ -4,7 +4,9 @@
     Dim canDelete As Boolean = CInt(If(ViewData("HasDeleteRights"), 0)) <> 0 AndAlso CInt(If(ViewData("HasFamilyLockedBy8501"), 0)) = 0
     Dim NameFor = Function(items As Object, id As Object) (From i In CType(items, IEnumerable(Of Object)) Where id IsNot Nothing AndAlso i.ID IsNot Nothing AndAlso i.ID.ToString() = id.ToString() Select CStr(i.Name)).FirstOrDefault() %>
 <%  ' A delete is refused while the child's family is locked by the 8501 queue (ValidateLockOnFamily, care.js); the monthly form posts its child (childID).
-    Dim lockCheck = "[{{""url"":""" & Url.Action("ValidateLockOnFamily") & """,""flag"":""result"",""with"":{{{0}""AttendanceDate"":""={1}""}},""message"":""The family is locked by the 8501 queue.""}}]" %>
+    Dim lockCheck = "[{{""url"":""" & Url.Action("ValidateLockOnFamily") & """,""flag"":""result"",""with"":{{{0}""AttendanceDate"":""={1}""}},""message"":""The family is locked by the 8501 queue.""}}]"
+    ' One anti-forgery token for all the days' Delete forms: each call, before the cookie is set, sets a new cookie that only its own form's token matches.
+    Dim token = Html.AntiForgeryToken() %>
 <h3>Attendance history</h3>
 <table>
     <tr><th>Date</th><th>Child</th><th>Absence</th><th>Total hours</th><th>Care time</th><th>Meals</th><th>Time in</th><th>Time out</th><th>Hours</th><th>Program</th><th>Classroom</th><th></th></tr>
@@ -20,7 +22,7 @@
         <td><%= Html.Encode(NameFor(ViewData("CareTimes"), att.CareTimeID)) %></td>
         <td><%= If(att.Breakfast, "B ", "") & If(att.Lunch, "L ", "") & If(att.Snack, "S ", "") & If(att.Dinner, "D", "") %></td>
         <td colspan="5"></td>
-        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>" data-checks='<%= Html.Encode(String.Format(lockCheck, """ChildID"":""=" & att.ChildID & """,", att.AttendanceDate.ToString("MM/dd/yyyy"))) %>'><%= Html.AntiForgeryToken() %><input type="submit" value="Delete" /></form><% End If %></td>
+        <td><% If daily And canDelete Then %><form data-call method="post" action="<%= Url.Action("DeleteDaily", New With {.AttendanceID = att.ID}) %>" data-checks='<%= Html.Encode(String.Format(lockCheck, """ChildID"":""=" & att.ChildID & """,", att.AttendanceDate.ToString("MM/dd/yyyy"))) %>'><%= token %><input type="submit" value="Delete" /></form><% End If %></td>
     </tr>
     <% For Each det In a.AttendanceDetailList %>
     <tr class="line"><td colspan="6"></td>
