@@ -23,7 +23,7 @@ Public Class Family9600SignatureQueueRepository
     End Sub
 
     Public Overrides Function Find(id As Integer) As MELRATIA9600
-        Return (From l In Entities.MELRATIA9600.Include("Family")
+        Return (From l In Entities.MELRATIA9600
                 Where l.ID = id
                 Select l).FirstOrDefault
     End Function

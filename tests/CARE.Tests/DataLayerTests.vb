@@ -140,11 +140,13 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
-    Public Sub The9600QueueListsTheFamilysReports()
+    Public Sub The9600QueueListsAndFindsTheFamilysReports()
         Dim data As New AttendanceFeeData()
         Dim reportID = AttendanceFeeData.Scalar("INSERT INTO ""tbl9600Report"" (""FamilyID"") VALUES (@p0) RETURNING ""9600ReportID""", data.FamilyID)
         Using db As New CAREEntities
-            Assert.Equal(reportID, New Family9600SignatureQueueRepository(db, TestData.NewUser(), data.FamilyID).List(data.FamilyID).Single().ID)
+            Dim repository As New Family9600SignatureQueueRepository(db, TestData.NewUser(), data.FamilyID)
+            Assert.Equal(reportID, repository.List(data.FamilyID).Single().ID)
+            Assert.Equal(reportID, repository.Find(reportID).ID)
         End Using
     End Sub
 
