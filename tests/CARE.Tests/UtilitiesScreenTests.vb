@@ -201,7 +201,10 @@ Public Class UtilitiesScreenTests
         Dim divisionID = CInt(Sql("INSERT INTO ""tlkpDivision"" (""DivisionCode"", ""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('T', 'Test', false, false) RETURNING ""DivisionID"""))
         Dim family = "/CaseManagement/Family/Show/" & NewFamily(Nothing, divisionID)
         Assert.Contains("You do not have permission to view data for families outside of your division.", Site.Fetch(session, family, Nothing))
-        Site.Post("/Utilities/User/UpdateDivisions/" & Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon).ToString(), "AllowedUserDivisions", "1," & divisionID)
+        Dim userID = Sql("SELECT ""UserID"" FROM ""tlkpUser"" WHERE ""Logon"" = @p0", logon).ToString()
+        ' The division selector takes no password in its address, nor writes one into its page.
+        Assert.DoesNotContain("Secr3tPw", Site.GetPage("/Utilities/User/DivisionSelector?userID=" & userID & "&Password=Secr3tPw"))
+        Site.Post("/Utilities/User/UpdateDivisions/" & userID, "AllowedUserDivisions", "1," & divisionID)
         Assert.DoesNotContain("You do not have permission", Site.Fetch(session, family, Nothing))
     End Sub
 
