@@ -78,7 +78,7 @@ Namespace CAREWeb.Areas.UtilitiesArea.Controllers
         <ValidateAntiForgeryToken()>
         Function SaveSignature(form As FormCollection) As JsonResult
             Dim ReportID As Integer = form("ReportID")
-            Dim report = CAREDataRepository.Entities.MELRATIA9600.FirstOrDefault(Function(e) e.ID = ReportID)
+            Dim report = Family9600SignatureQueueRepository.Find(ReportID)
             If report Is Nothing OrElse Not Family9600SignatureQueueRepository.SecurityValidations.CheckUserDataRestrictionRights(CAREDataRepository.UserID, "Add", SecurityValidator.RestrictionType.Family, report.FamilyID) Then Return Json(New With {Key .Status = "Failure"})
             Dim _MELRATIA9600Image As New MELRATIA9600Image
             _MELRATIA9600Image.C9600ReportID = ReportID
