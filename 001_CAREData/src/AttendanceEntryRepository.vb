@@ -598,7 +598,7 @@ Public Class AttendanceEntryRepository
 
                 If ValidateDivision(Nothing, providerID, startDate, stopDate, ClassroomID, "Attendance") Then
                     Dim databaseMethods As New DatabaseUtilities(Entities.Connection)
-                    Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_SubmitBulkAttendance", procedureParameters.ToArray) <> 0
+                    Return databaseMethods.ExecuteProcedure("sfrmAttendanceEntry_SubmitBulkAttendance", procedureParameters.ToArray) = 0
                 Else
                     Throw New ModelValidation.ModelValidationException("You do not have permission to add data for families outside of your division.")
                 End If

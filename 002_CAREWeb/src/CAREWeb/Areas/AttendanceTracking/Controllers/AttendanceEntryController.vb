@@ -392,7 +392,7 @@ Namespace CAREWeb.Areas.AttendanceTracking.Controllers
                         success = -2
                     Else
                         Dim submitSuccess As String = _AttRepository.SubmitBulk(classroomid, providerid, StartDate, StopDate).ToString()
-                        success = 1
+                        success = If(CBool(submitSuccess), 1, -1)
                     End If
                 End If
                 Return Json(New With {.success = success}, JsonRequestBehavior.AllowGet)
