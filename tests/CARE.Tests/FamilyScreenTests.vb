@@ -1072,6 +1072,7 @@ Public Class FamilyScreenTests
         Dim screen = "/CaseManagement/IncomeFee/" & record & "/Income/"
         Assert.Contains("name=""FamilyIncomeFeeHistoryID"" type=""text"" value=""" & record & """", Site.GetPage(screen & "Add"))
         Assert.Equal("Ann " & lastName, PageCalls.CallFill(Site, Site.GetPage(screen & "Add"), "ReturnFamilyMemberName", "FamilyMemberID", "1"))
+        Assert.Equal("Ann " & lastName, Site.GetPage(screen & "ReturnFamilyMemberName/1"))
         Dim source = Sql("SELECT ""IncomeSourceID"" FROM ""tlnkFamilyIncome"" WHERE ""IncomeFeeID"" = " & record).ToString()
         Site.Post(screen & "Create", "FamilyIncomeFeeHistoryID", record.ToString(), "IncomeSourceID", source, "FamilyMemberID", "1", "FamilyMemberName", "Ann", "IncomeAmount", "2600",
                   "IncomeCalculationMethod", "1", "IncomeDescription", "Wages", "CalcTotalAmount1", "2000", "CalcWeeklyHrs1", "40", "CalcTotalAmount2", "600", "IncomeDescription2", "Tips")

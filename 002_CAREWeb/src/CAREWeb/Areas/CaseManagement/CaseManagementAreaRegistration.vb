@@ -109,11 +109,12 @@ Namespace CAREWeb.Areas.CaseManagement
             context.MapRoute("FamilyIncomeFeeHistory", "CaseManagement/Family/{parentId}/IncomeFee/{action}/{id}",
             New With {.controller = "FamilyIncomeFeeHistory", .id = UrlParameter.Optional})
 
-            context.MapRoute("FamilyIncome", "CaseManagement/IncomeFee/{parentId}/Income/{action}/{id}",
-            New With {.controller = "FamilyIncome", .id = UrlParameter.Optional})
-
+            ' This must stay above FamilyIncome, which would read the member ID as id.
             context.MapRoute("FamilyMemberLookup", "CaseManagement/IncomeFee/{parentId}/Income/ReturnFamilyMemberName/{familyMemberID}",
                                    New With {.controller = "FamilyIncome", .action = "ReturnFamilyMemberName"})
+
+            context.MapRoute("FamilyIncome", "CaseManagement/IncomeFee/{parentId}/Income/{action}/{id}",
+            New With {.controller = "FamilyIncome", .id = UrlParameter.Optional})
 
             context.MapRoute("FamilyEligibility", "CaseManagement/Family/{parentId}/Eligibility/{action}/{id}",
                         New With {.controller = "FamilyEligibility", .id = UrlParameter.Optional})
