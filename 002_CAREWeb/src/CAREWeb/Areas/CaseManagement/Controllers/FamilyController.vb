@@ -1332,7 +1332,7 @@ Public Class FamilyController
         Try
             _Family = FamilyRepository.Find(id)
 
-            ViewData("FamilyNOAs") = FamilyRepository.FamilyEmployments(id)
+            ViewData("FamilyNOAs") = FamilyRepository.FamilyNOAs(id)
         Catch ex As ModelValidationException
             'Display problems
             ProcessValidationErrors(ex, FamilyRepository)
