@@ -453,7 +453,7 @@ Public Class ProviderPaymentQueueRepository
     ''' <summary>
     ''' Posts the filtered queue rows to the ledger through sinsAPLedger.
     ''' </summary>
-    Public Function Post(divisionID As Integer, controlNumberFrom As String, controlNumberTo As String, serviceDateFrom As Nullable(Of Date), serviceDateTo As Nullable(Of Date), dateSubmittedFrom As Nullable(Of Date), dateSubmittedTo As Nullable(Of Date), programID As Nullable(Of Integer), providerID As Nullable(Of Integer), providerAPID As String, providerTypeID As Nullable(Of Integer), methodOfPayment As Nullable(Of Byte), childID As Nullable(Of Integer), familyID As Nullable(Of Integer), specialistID As Nullable(Of Integer), userID As Nullable(Of Integer), payFamily As Nullable(Of Byte), onHold As Nullable(Of Byte), sortBy As Nullable(Of Integer), voucherDate As Nullable(Of Date), Optional fixedPayments As Nullable(Of Integer) = 0) As Boolean
+    Public Function Post(divisionID As Integer, controlNumberFrom As String, controlNumberTo As String, serviceDateFrom As Nullable(Of Date), serviceDateTo As Nullable(Of Date), dateSubmittedFrom As Nullable(Of Date), dateSubmittedTo As Nullable(Of Date), programID As Nullable(Of Integer), programGroupID As Nullable(Of Integer), providerID As Nullable(Of Integer), providerAPID As String, providerTypeID As Nullable(Of Integer), methodOfPayment As Nullable(Of Byte), childID As Nullable(Of Integer), familyID As Nullable(Of Integer), specialistID As Nullable(Of Integer), userID As Nullable(Of Integer), payFamily As Nullable(Of Byte), onHold As Nullable(Of Byte), sortBy As Nullable(Of Integer), voucherDate As Nullable(Of Date), Optional fixedPayments As Nullable(Of Integer) = 0) As Boolean
         ' Posting needs add rights on both VoucherHistoryForm and this form. The history right is
         ' checked first, so a user lacking both gets that validator's summary.
         If ProviderPaymentHistorySecurityValidations.HasAddRights("You do not have permission to post payments.", 0) Then
@@ -472,6 +472,7 @@ Public Class ProviderPaymentQueueRepository
                     parameters.Add(New SqlClient.SqlParameter("@criDateSubmittedFrom", dateSubmittedFrom))
                     parameters.Add(New SqlClient.SqlParameter("@criDateSubmittedTo", dateSubmittedTo))
                     parameters.Add(New SqlClient.SqlParameter("@criProgramID", DefaultIfEmpty(programID, DBNull.Value)))
+                    parameters.Add(New SqlClient.SqlParameter("@criProgramGroupID", DefaultIfEmpty(programGroupID, DBNull.Value)))
                     parameters.Add(New SqlClient.SqlParameter("@criProviderID", DefaultIfEmpty(providerID, DBNull.Value)))
                     parameters.Add(New SqlClient.SqlParameter("@criProviderAPID", DefaultIfEmpty(providerAPID, DBNull.Value)))
                     parameters.Add(New SqlClient.SqlParameter("@criProviderTypeID", providerTypeID))

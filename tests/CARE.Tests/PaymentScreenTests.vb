@@ -226,6 +226,17 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
+    ''' <summary>The queue filtered by a program group that none of the child's payments are in lists none of them, and its Post posts none.</summary>
+    <Fact>
+    Public Sub QueuePostedUnderAProgramGroupPostsOnlyWhatTheListShows()
+        Dim c = PaymentCase.Create()
+        c.Queue()
+        Dim group = PaymentCase.Scalar($"INSERT INTO ""tlkpProgramGroup"" (""ProgramGroup"", ""TSEPreventPresentMonth"", ""TSEPreventFutureMonth"", ""TSEPreventPriorFiscalStart"") VALUES ('G{c.Tag}', false, false, false) RETURNING ""ProgramGroupID""").ToString()
+        Assert.Equal(0, CountOf(Site.GetPage(Area & $"ProviderPaymentQueue/ShowDetail?divisionID=0&childID={c.Child}&programGroupID={group}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"), "class=""queue-row"""))
+        Assert.Contains("""success"":true", PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentQueue"), "ProviderPaymentQueue/Post", "childID", c.Child, "programGroupID", group))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}")))
+    End Sub
+
     ''' <summary>The queue's items held by their queue IDs; held and released as filtered (HoldAll), a line deleted from the
     ''' list (DeleteDetail), the pre-voucher print format told, and the specialists listed for the criteria.</summary>
     <Fact>

@@ -1048,7 +1048,7 @@ $$;
 CREATE OR REPLACE FUNCTION "sinsAPLedger"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
     "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
     "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
-    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
     "crimethodOfPayment" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
     "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
     "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
@@ -1064,7 +1064,7 @@ BEGIN
     CREATE TEMP TABLE IF NOT EXISTS pp_post (LIKE "tblProviderPaymentQueue") ON COMMIT DROP;
     DELETE FROM pp_post;
     INSERT INTO pp_post SELECT q.* FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
-        "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", 0, "criProviderID", "criProviderAPID",
+        "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
         "criProviderTypeID", "crimethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
         "criFixedPayments", "criOnHold") q
     WHERE NOT q."OnHold" AND (q."LockedUserID" IS NULL OR q."LockedUserID" = "criPostUserID");
