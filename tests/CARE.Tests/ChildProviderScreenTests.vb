@@ -356,6 +356,12 @@ Public Class ChildProviderScreenTests
         Assert.Contains("""familyFeeSchedule"":2", PageCalls.CallFill(Site, row, "ProgramFamilyFeeSchedule", "ProgramID", program.ID.ToString()))
     End Sub
 
+    ''' <summary>The dashboard of a schedule that is not there says so.</summary>
+    <Fact>
+    Public Sub ScheduleDashboardOfAMissingScheduleSaysSo()
+        Assert.Contains("The schedule does not exist in the system.", Site.GetPage("/CaseManagement/Schedule/Dashboard/" & Integer.MaxValue & "?ScheduleDetailView=0"))
+    End Sub
+
     ''' <summary>A new schedule with a provider at its maximum enrollment is flagged by the check its Add form names;
     ''' the enrollment page saves its working copy (SaveAllDetail) and comes back to it.</summary>
     <Fact>

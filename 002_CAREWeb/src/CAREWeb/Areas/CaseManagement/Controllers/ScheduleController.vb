@@ -601,7 +601,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             ViewData("ScheduleID") = YourSchedule.ID
             ViewData("ChildID") = YourSchedule.ChildID
             ViewData("ProviderID") = YourSchedule.ProviderID
-            ViewData("ProviderTypeID") = YourSchedule.Provider.ProviderTypeID
+            ViewData("ProviderTypeID") = YourSchedule.Provider?.ProviderTypeID
             ViewData("StartDate") = YourSchedule.StartDate
             ViewData("StopDate") = YourSchedule.StopDate
             ViewData("UseCurrentDate") = YourSchedule.UseCurrentDate
