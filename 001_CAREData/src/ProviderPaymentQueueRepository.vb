@@ -407,7 +407,7 @@ Public Class ProviderPaymentQueueRepository
     ''' Holds or releases, by the hold flag, every row the filters match, after edit and division
     ''' checks.
     ''' </summary>
-    Public Function HoldAll(divisionID As Integer, controlNumberFrom As String, controlNumberTo As String, serviceDateFrom As Nullable(Of Date), serviceDateTo As Nullable(Of Date), dateSubmittedFrom As Nullable(Of Date), dateSubmittedTo As Nullable(Of Date), programID As Nullable(Of Integer), providerID As Nullable(Of Integer), providerAPID As String, providerTypeID As Nullable(Of Integer), methodOfPayment As Nullable(Of Byte), childID As Nullable(Of Integer), familyID As Nullable(Of Integer), specialistID As Nullable(Of Integer), userID As Nullable(Of Integer), payFamily As Nullable(Of Byte), onHold As Nullable(Of Byte), sortBy As Nullable(Of Integer), voucherDate As Nullable(Of Date), hold As Boolean, Optional fixedPayments As Nullable(Of Integer) = 0) As Boolean
+    Public Function HoldAll(divisionID As Integer, controlNumberFrom As String, controlNumberTo As String, serviceDateFrom As Nullable(Of Date), serviceDateTo As Nullable(Of Date), dateSubmittedFrom As Nullable(Of Date), dateSubmittedTo As Nullable(Of Date), programID As Nullable(Of Integer), programGroupID As Nullable(Of Integer), providerID As Nullable(Of Integer), providerAPID As String, providerTypeID As Nullable(Of Integer), methodOfPayment As Nullable(Of Byte), childID As Nullable(Of Integer), familyID As Nullable(Of Integer), specialistID As Nullable(Of Integer), userID As Nullable(Of Integer), payFamily As Nullable(Of Byte), onHold As Nullable(Of Byte), sortBy As Nullable(Of Integer), voucherDate As Nullable(Of Date), hold As Boolean, Optional fixedPayments As Nullable(Of Integer) = 0) As Boolean
         If SecurityValidations.HasEditRights("You do not have permission to hold or release payments.", 0) Then
             ' The lookup gets the same filter values as the procedure call below, so the divisions
             ' checked come from the rows being held or released.
@@ -422,6 +422,7 @@ Public Class ProviderPaymentQueueRepository
                 parameters.Add(New SqlClient.SqlParameter("@criDateSubmittedFrom", dateSubmittedFrom))
                 parameters.Add(New SqlClient.SqlParameter("@criDateSubmittedTo", dateSubmittedTo))
                 parameters.Add(New SqlClient.SqlParameter("@criProgramID", DefaultIfEmpty(programID, DBNull.Value)))
+                parameters.Add(New SqlClient.SqlParameter("@criProgramGroupID", DefaultIfEmpty(programGroupID, DBNull.Value)))
                 parameters.Add(New SqlClient.SqlParameter("@criProviderID", DefaultIfEmpty(providerID, DBNull.Value)))
                 parameters.Add(New SqlClient.SqlParameter("@criProviderAPID", DefaultIfEmpty(providerAPID, DBNull.Value)))
                 parameters.Add(New SqlClient.SqlParameter("@criProviderTypeID", providerTypeID))

@@ -226,7 +226,7 @@ Public Class PaymentScreenTests
         End Try
     End Sub
 
-    ''' <summary>The queue filtered by a program group that none of the child's payments are in lists none of them, and its Post posts none.</summary>
+    ''' <summary>The queue filtered by a program group that none of the child's payments are in lists none of them, and its Post posts none, its HoldAll holds none.</summary>
     <Fact>
     Public Sub QueuePostedUnderAProgramGroupPostsOnlyWhatTheListShows()
         Dim c = PaymentCase.Create()
@@ -235,6 +235,8 @@ Public Class PaymentScreenTests
         Assert.Equal(0, CountOf(Site.GetPage(Area & $"ProviderPaymentQueue/ShowDetail?divisionID=0&childID={c.Child}&programGroupID={group}&payFamily=2&onHold=2&fixedPayments=2&methodOfPayment=0&sortBy=0"), "class=""queue-row"""))
         Assert.Contains("""success"":true", PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentQueue"), "ProviderPaymentQueue/Post", "childID", c.Child, "programGroupID", group))
         Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblAPLedger"" WHERE ""ChildID"" = {c.Child}")))
+        Assert.Contains("""success"":true", PageCalls.CallForm(Site, Site.GetPage(Area & "ProviderPaymentQueue"), "HoldAll", "childID", c.Child, "programGroupID", group))
+        Assert.Equal(0L, CLng(PaymentCase.Scalar($"SELECT count(*) FROM ""tblProviderPaymentQueue"" WHERE ""ChildID"" = {c.Child} AND ""OnHold""")))
     End Sub
 
     ''' <summary>The queue's items held by their queue IDs; held and released as filtered (HoldAll), a line deleted from the

@@ -954,7 +954,7 @@ $$;
 CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_HoldAll"("criDivisionID" integer DEFAULT NULL, "criControlNumberFrom" text DEFAULT NULL,
     "criControlNumberTo" text DEFAULT NULL, "criServiceDateFrom" timestamp DEFAULT NULL, "criServiceDateTo" timestamp DEFAULT NULL,
     "criDateSubmittedFrom" timestamp DEFAULT NULL, "criDateSubmittedTo" timestamp DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
-    "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
+    "criProgramGroupID" integer DEFAULT NULL, "criProviderID" integer DEFAULT NULL, "criProviderAPID" text DEFAULT NULL, "criProviderTypeID" integer DEFAULT NULL,
     "crimethodOfPayment" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL,
     "criSpecialistID" integer DEFAULT NULL, "criUserID" integer DEFAULT NULL, "criPayFamily" integer DEFAULT NULL,
     "criFixedPayments" integer DEFAULT NULL, "criOnHold" integer DEFAULT NULL, "criSortBy" integer DEFAULT NULL,
@@ -962,7 +962,7 @@ CREATE OR REPLACE FUNCTION "sfrmProviderPaymentQueue_HoldAll"("criDivisionID" in
 LANGUAGE sql AS $$
     WITH u AS (UPDATE "tblProviderPaymentQueue" SET "OnHold" = coalesce("criHold", true) WHERE "QueueID" IN (
                    SELECT q."QueueID" FROM "ppQueue"("criDivisionID", "criControlNumberFrom", "criControlNumberTo", "criServiceDateFrom",
-                       "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", 0, "criProviderID", "criProviderAPID",
+                       "criServiceDateTo", "criDateSubmittedFrom", "criDateSubmittedTo", "criProgramID", "criProgramGroupID", "criProviderID", "criProviderAPID",
                        "criProviderTypeID", "crimethodOfPayment", "criChildID", "criFamilyID", "criSpecialistID", "criUserID", "criPayFamily",
                        "criFixedPayments", "criOnHold") q) RETURNING 1)
     SELECT count(*)::integer FROM u

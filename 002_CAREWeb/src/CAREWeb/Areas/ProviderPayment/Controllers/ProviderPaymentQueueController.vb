@@ -376,7 +376,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
         <HttpPost> _
         Function HoldAll(ByVal divisionID As Integer, ByVal controlNumberFrom As String, ByVal controlNumberTo As String, ByVal month As Nullable(Of Integer),
                          ByVal year As Nullable(Of Integer), ByVal dateSubmittedFrom As Nullable(Of DateTime), ByVal dateSubmittedTo As Nullable(Of DateTime),
-                         ByVal programID As Nullable(Of Integer), ByVal providerID_criteria As Nullable(Of Integer), ByVal providerAPID As String,
+                         ByVal programID As Nullable(Of Integer), ByVal programGroupID As Nullable(Of Integer), ByVal providerID_criteria As Nullable(Of Integer), ByVal providerAPID As String,
                           ByVal providerTypeID As Nullable(Of Integer), ByVal methodOfPayment As Nullable(Of Byte),
                          ByVal childID As Nullable(Of Integer), ByVal familyID As Nullable(Of Integer),
                          ByVal specialistID As Nullable(Of Integer), ByVal userID As Nullable(Of Integer),
@@ -402,7 +402,7 @@ Namespace CAREWeb.Areas.ProviderPayment.Controllers
                 ' actions. Here too -1 marks a failure.
                 Return Json(New With {.success = _PPRepository.HoldAll(divisionID, ReplaceValue(controlNumberFrom, ""), ReplaceValue(controlNumberTo, ""), vStartMonth, vStopMonth,
                                                                               dateSubmittedFrom, dateSubmittedTo,
-                                                                              ReplaceValue(programID, 0), ReplaceValue(providerID_criteria, 0), ReplaceValue(providerAPID, ""), providerTypeID, ReplaceValue(methodOfPayment, 0),
+                                                                              ReplaceValue(programID, 0), ReplaceValue(programGroupID, 0), ReplaceValue(providerID_criteria, 0), ReplaceValue(providerAPID, ""), providerTypeID, ReplaceValue(methodOfPayment, 0),
                                                                               ReplaceValue(childID, 0), ReplaceValue(familyID, 0), ReplaceValue(specialistID, 0), ReplaceValue(userID, 0),
                                                                               payFamily, ReplaceValue(onHold, 2), sortBy, voucherDate, hold, fixedPayments
                                                                               )
