@@ -696,6 +696,15 @@ Public Class ReportsCTests
         Assert.Equal(spanish, Sql("SELECT ""DocumentLanguageID"" FROM ""tlnkFamilyNOA"" WHERE ""NOAText"" = 'Lang " & T & "'").ToString())
     End Sub
 
+    ''' <summary>An eligibility notice (type 4) in ELRATIA's layout (DALLAFEN format 9) for a family whose document language is Spanish prints in Spanish.</summary>
+    <Fact>
+    Public Sub ELRATIAEligibilityNoticeInSpanish()
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1").ToString()
+        Dim spanish = Sql("INSERT INTO ""tlkpNativeLanguage"" (""NativeLanguage"") VALUES ('Spanish') RETURNING ""NativeLanguageID""").ToString()
+        Sql("UPDATE ""tlnkFamilyNOA"" SET ""ReportFormat"" = 4, ""DocumentLanguageID"" = " & spanish & " WHERE ""FamilyNOAID"" = " & noa)
+        AssertPdf(WithOption("FamilyNOAFormatDALLAFEN", "9", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)), "CalWORKs Cuidado Infantil - Stage 1", "Kim Kid" & T)
+    End Sub
+
     ''' <summary>A notice in the state's layout (type 5) for a family added on its screen, with no fee on record, prints from the notices page.</summary>
     <Fact>
     Public Sub ANewFamilysNoticeWithoutAFeePrints()

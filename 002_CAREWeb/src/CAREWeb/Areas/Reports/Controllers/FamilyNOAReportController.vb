@@ -899,7 +899,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
                      Me.StoredProcedureName = "srptFamilyNOA_ELRATIA_ST106"
 
                      If spanish Then
-                        Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST106
+                        Report = New FamilyNOAReport_DALLAFEN_ELRATIASpanish_ST106
                      Else
                         Report = New FamilyNOAReport_DALLAFEN_ELRATIA_ST106
                      End If
