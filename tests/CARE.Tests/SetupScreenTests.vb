@@ -529,6 +529,17 @@ Public Class SetupScreenTests
         Assert.Contains("successfully deleted", Site.Post("/Setup/Agency/Delete/" & id))
     End Sub
 
+    ''' <summary>Saving an agency with its signature inputs left empty keeps its stored signature.</summary>
+    <Fact>
+    Public Sub AgencySavedWithoutNewSignaturesKeepsThem()
+        Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
+        PostWithFiles(Site.GetPage("/Setup/Agency/Add"), "/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
+        Dim id = CInt(Regex.Match(Site.GetPage("/Setup/Agency"), "<td>" & name & "</td>.*?/Setup/Agency/Edit/(\d+)\?", RegexOptions.Singleline).Groups(1).Value)
+        AttendanceFeeData.Execute("INSERT INTO ""tblAgencyImage"" (""AgencyID"", ""Signature1"") VALUES (@p0, 'sig'::bytea)", id)
+        PostWithFiles(Site.GetPage("/Setup/Agency/Edit/" & id), "/Setup/Agency/Update/" & id, Nothing, "AgencyID", id.ToString(), "Name", name, "Inactive", "false")
+        Assert.Equal("sig", AttendanceFeeData.Scalar("SELECT encode(""Signature1"", 'escape') FROM ""tblAgencyImage"" WHERE ""AgencyID"" = @p0", id))
+    End Sub
+
     ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) in its first upload and no other files.</summary>
     Private Function PostWithFiles(page As String, path As String, logo As String, ParamArray fields As String()) As String
         Dim boundary = "care" & Guid.NewGuid().ToString("N")

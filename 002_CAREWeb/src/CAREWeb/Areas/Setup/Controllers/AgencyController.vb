@@ -453,8 +453,9 @@ Public Class AgencyController
         Sig2FileUpload.InputStream.Read(Sig2FileData, 0, Sig2FileLength)
 
         AgencyImage.Image = LogofileData
-        AgencyImage.Signature1 = Sig1FileData
-        AgencyImage.Signature2 = Sig2FileData
+        ' An empty signature input keeps the stored signature, as the logo does below.
+        If Sig1FileLength > 0 OrElse ExistingAgencyImage Is Nothing Then AgencyImage.Signature1 = Sig1FileData
+        If Sig2FileLength > 0 OrElse ExistingAgencyImage Is Nothing Then AgencyImage.Signature2 = Sig2FileData
 
         AgencyImage.AgencyID = form("AgencyID")
         If ExistingAgencyImage Is Nothing Then
