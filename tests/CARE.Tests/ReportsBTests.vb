@@ -342,6 +342,17 @@ Public Class ReportsBTests
         AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReportSingle", "CertificateID=" & certificate), "Este acuerdo no es transferible|Kim Kid{T}")
     End Sub
 
+    <Fact>
+    Public Sub SpanishAmendmentPrintsEachScheduleBoxOnce()
+        ' The Bananas amendment in Spanish (type 9): the schedule line's boxes print once, none twice at its place.
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        Dim file = Report("/Reports/CertificateReport/PrintCertificate", "CertificateID=" & certificate &
+                          "&CertificateType=9&Amendment=true&Spanish=true&EffectiveDate=3/1/2026&DivisionID=1&PrintAddress=1&SortBy=4&ReportFormat=1")
+        AssertPdf(file, "Kim Kid{T}|[X] ")
+        Dim texts = System.Text.RegularExpressions.Regex.Matches(file, "BT [^\n]* Tj ET").Cast(Of System.Text.RegularExpressions.Match)().Select(Function(m) m.Value).ToList()
+        Assert.Equal(texts.Count, texts.Distinct().Count())
+    End Sub
+
     ''' <summary>A world of our own whose family has a fee schedule of its own (the full-time and part-time fees of its size) and the fee type.</summary>
     Private Sub OwnFees(feeType As Integer, fullTime As String, partTime As String)
         Own()
