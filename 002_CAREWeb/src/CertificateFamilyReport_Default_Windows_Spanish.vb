@@ -88,7 +88,7 @@ Partial Public Class CertificateFamilyReport_Default_Windows_Spanish
         ' PaidByAgency becomes False.
         Fields("PaidByAgency").Value = Not (DefaultIfEmpty(Fields("PaidByParent").Value, True))
         ' The colon is added only when a fee rate type exists. Otherwise the field is empty.
-        Fields("FeeRateType").Value = IIf(DefaultIfEmpty(Fields("FeeRateType").Value, Nothing) Is Nothing, "", Fields("FeeRateType").Value + ":")
+        Fields("FeeRateType").Value = IIf(DefaultIfEmpty(Fields("FeeRateTypeSpanish").Value, Nothing) Is Nothing, "", Fields("FeeRateTypeSpanish").Value + ":")
 
         ' Fields("Image") can be Nothing when the data source has no such column. Both checks are
         ' needed before the byte cast.
