@@ -72,11 +72,12 @@ Public Module DataGridHelper_Sorting
         Dim currentPageIndex As Integer = CInt(helper.ViewContext.RouteData.Values("Page"))
 
         ' The page size is fixed at 10 and the sort defaults to "ID". Every item passed in is rendered as a
-        ' row, so any slicing must happen before this call.
+        ' row, so any slicing must happen before this call; a page from ToPagedList brings the total count
+        ' of all its items, so the page links cover every page.
         Dim sortExpression As String = CStr(helper.ViewContext.RouteData.Values("sort"))
         If String.IsNullOrEmpty(sortExpression) Then sortExpression = helper.ViewContext.HttpContext.Request.QueryString("sort")
         If String.IsNullOrEmpty(sortExpression) Then sortExpression = "ID"
-        Dim pagedItems As New PagedList(Of T)(items, currentPageIndex, 10, items.Count, sortExpression)
+        Dim pagedItems As New PagedList(Of T)(items, currentPageIndex, 10, If(TypeOf items Is PagedList(Of T), DirectCast(items, PagedList(Of T)).TotalItemCount, items.Count), sortExpression)
 
         RenderPagerRow(Of T)(helper, writer, pagedItems, columns.Count())
 
