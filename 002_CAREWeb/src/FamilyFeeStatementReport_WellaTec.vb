@@ -52,7 +52,7 @@ Public Class FamilyFeeStatementReport_WellaTec
             Fields("TotalAmountDueIDF").Value = Fields("FinalTotalDue").Value
         End If
         Fields("DueDate").Value = Parameters("_DueDate").Value
-        Fields("AgencyCityStZip").Value = Fields("AgencyCityStZip").Value
+        Fields("AgencyCityStZip").Value = Utilities.FixCityStateZip(Fields("AgencyCity").Value, Fields("AgencyState").Value, Fields("AgencyZip").Value, True)
         If LogoImage.Image Is Nothing AndAlso imageByte IsNot Nothing AndAlso imageByte.Length > 1 Then
             Dim ms As MemoryStream = New MemoryStream(imageByte)
             Dim logo As System.Drawing.Image = System.Drawing.Image.FromStream(ms)
