@@ -47,7 +47,7 @@ Public Class FamilyFeeStatementReport_SELVITOR
         ' Every family gets the same due date, taken from the report parameter.
         Me.Fields.Item("DueDate").Value = Me.Parameters("_DueDate").Value
 
-        Me.Fields.Item("AgencyCityStZip").Value = Me.Fields("AgencyCityStZip").Value
+        Me.Fields.Item("AgencyCityStZip").Value = Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZip").Value, True)
 
     End Sub
 

@@ -45,7 +45,7 @@ Public Class FamilyFeeStatementReport_TALREVAN
 
         Me.Fields("DueDate").Value = Me.Parameters("_DueDate").Value
 
-        Me.Fields("AgencyCityStZip").Value = Me.Fields("AgencyCityStZip").Value
+        Me.Fields("AgencyCityStZip").Value = Utilities.FixCityStateZip(Me.Fields("AgencyCity").Value, Me.Fields("AgencyState").Value, Me.Fields("AgencyZip").Value, True)
 
         ' A null, empty or one-byte logo is skipped, and the picture keeps its designer value. The
         ' image is built from the bytes once, on the first fetched row.
