@@ -607,6 +607,21 @@ Public Class ReportsCTests
     End Sub
 
     <Fact>
+    Public Sub FeeStatementsPrintTheAgencysCityStateZip()
+        ' The WellaTec (23), TALREVAN (4) and SELVITOR (8) layouts put the agency's city, state and ZIP+4 together as the other layouts do.
+        Dim old = Sql("SELECT json_build_array(""City"", ""State"", ""ZipCode"")::text FROM ""tblAgency"" WHERE ""AgencyID"" = 1").ToString()
+        Sql("UPDATE ""tblAgency"" SET ""City"" = 'Town" & T & "', ""State"" = 'CA', ""ZipCode"" = '958141234' WHERE ""AgencyID"" = 1")
+        Try
+            For Each layout In {"23", "4", "8"}
+                AssertPdf(WithOption("FamilyFeeStatement", layout, Function() Post("/Reports/FamilyFeeStatementReport/DisplayReport", "DivisionID_SubForm", "1",
+                    "FamilyID", Fam.ToString(), "StartDate", "03/01/2026", "StopDate", "03/31/2026", "DueDate", "04/15/2026", "ReportHeaderVal", "1")), "Town" & T & ", CA 95814-1234")
+            Next
+        Finally
+            Sql("UPDATE ""tblAgency"" SET ""City"" = j->>0, ""State"" = j->>1, ""ZipCode"" = j->>2 FROM (SELECT '" & old & "'::json j) o WHERE ""AgencyID"" = 1")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ReceiptAndHourlyCountAgencyLayouts()
         AssertPdf(WithOption("FamilyFeeReceiptFormat", "2", Function() Report("/Reports/FamilyFeePaymentReceiptReport/DisplayReport", "DivisionID", "1",
                   "FamilyID", Fam.ToString(), "TransactionStartDate", "01/01/2026", "TransactionStopDate", "12/31/2026")), "Pat Fam" & T, "99-" & T, "RECEIPT")
