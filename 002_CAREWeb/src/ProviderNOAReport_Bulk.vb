@@ -155,7 +155,8 @@ Partial Public Class ProviderNOAReport_Bulk
     End Sub
 
     Private Sub ProviderNOAReport_Bulk_ReportStart(sender As Object, e As EventArgs) Handles MyBase.ReportStart
-        Dim isSpanish As Boolean = chkSpanish.Checked
+        ' No control is bound yet, so the language is the first certificate's Spanish field.
+        Dim isSpanish As Boolean = Utilities.DefaultIfEmpty(Me.Fields("Spanish").Value, False)
         ' ReportStart fires before any row is formatted, so noaFormat is set here once for the
         ' whole batch and then read by Detail_Format for every certificate.
         Me.noaFormat = CType(Me.Parameters("_ProviderNOAReportFormat").Value, Integer)

@@ -462,6 +462,18 @@ Public Class ReportsDTests
             "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat=1&EffectiveDate=12/31/2026"), "Pat Fam{T}|Kim Kid{T}"))
     End Sub
 
+    ''' <summary>A Spanish-speaking provider's notices in bulk in the TALREVAN layout (ProviderNOAFormat 4) take the Spanish top margin
+    ''' (0.25 in), not the English 0.05 in: the notice's "Sch ID:" lies 14.4 pt lower, below 680 pt from the page's foot.</summary>
+    <Fact>
+    Public Sub SpanishProviderNoticesInBulkTakeTheSpanishMargins()
+        Sql("UPDATE ""tblProvider"" SET ""SpanishSpeaking"" = true WHERE ""ProviderID"" = " & Prov)
+        Dim file As String = Nothing
+        ChildProviderData.WithOption("ProviderNOAFormat", "4", Sub() file = Report("/Reports/ProviderNOAReport/DisplayReport",
+            "DivisionID=0&FamilyID=0&ChildID=0&ProviderID_Criteria={P}&Address=1&ReportFormat=0&EffectiveDate=03/02/2026"))
+        AssertPdf(file, "Notas|Kim Kid{T}")
+        Assert.InRange(Double.Parse(RegularExpressions.Regex.Match(file, "[\d.]+ ([\d.]+) Td \(Sch ID:\) Tj").Groups(1).Value, Globalization.CultureInfo.InvariantCulture), 670, 680)
+    End Sub
+
     <Fact>
     Public Sub NonOperationalDays_CountedPerProvider()
         Dim file = Report("/Reports/ProviderNonOpDaysReport/DisplayReport", "ProviderID={P}&StartDate=01/01/2026&StopDate=03/31/2026")
