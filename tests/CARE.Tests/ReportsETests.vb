@@ -355,7 +355,8 @@ Public Class ReportsETests
     <Fact>
     Public Sub VoucherAndCheckLayoutsOfTheSystemOptions()
         Dim checks = "CheckRun=false&DivisionID=1&ProviderID={Prov}&BatchIDFrom=1&BatchIDTo=1&StartingCheckNumber=9001&CheckDate=6/10/2026&IncludePreviouslyPrintedChecks=true"
-        For Each layout In {"VoucherReportFormat|0|2|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kim Kid{T}|P{T}|617.2800",
+        ' The NorreZa layout (VoucherReportFormat 2) prints in its page footer the date of the batch it ends on (7004's, 6/5/2026).
+        For Each layout In {"VoucherReportFormat|0|2|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kim Kid{T}|P{T}|617.2800|Batched 6/5/2026",
                             "VoucherReportFormat|0|3|DisplayReport|DivisionID=1&ProviderID={Prov}|AP{T}|Kid{T}, Kim|New program {T}|-20.2500",
                             "CheckFormat|1|2|PrintCheckReport|" & checks & "|Kim Kid{T}", "CheckFormat|1|3|PrintCheckReport|" & checks & "|Kim Kid{T}",
                             "CheckFormat|1|4|PrintCheckReport|" & checks & "|Kim Kid{T}", "CheckFormat|1|5|PrintCheckReport|" & checks & "|Kim Kid{T}",

@@ -1452,7 +1452,7 @@ LANGUAGE sql STABLE AS $$
     ORDER BY v."ProviderName", 5, 7
 $$;
 
--- The vouchers of the 4Cs layout: the lines numbered within their batch.
+-- The vouchers of the 4Cs layout: the lines numbered within their batch, each with its batch's date (its first voucher date).
 CREATE OR REPLACE FUNCTION "srptVoucher4CsVelvora"("criDivisionID" integer DEFAULT NULL, "criBatchIDFrom" integer DEFAULT NULL, "criBatchIDTo" integer DEFAULT NULL,
     "criControlNumberFrom" text DEFAULT NULL, "criControlNumberTo" text DEFAULT NULL, "criVoucherIDFrom" integer DEFAULT NULL,
     "criVoucherIDTo" integer DEFAULT NULL, "criFamilyID" integer DEFAULT NULL, "criChildID" integer DEFAULT NULL, "criProgramID" integer DEFAULT NULL,
@@ -1467,12 +1467,13 @@ CREATE OR REPLACE FUNCTION "srptVoucher4CsVelvora"("criDivisionID" integer DEFAU
     "criWarrantNumber" text DEFAULT NULL, "criDataSource" integer DEFAULT NULL)
 RETURNS TABLE ("ProviderCount" bigint, "ProgramCode" text, "Units" numeric, "RateTypeAbbr" text, "Rate" numeric, "Total" numeric, "ScheduleID" integer,
                "VoucherMonth" text, "ChildID" integer, "IdentityID" bigint, "MaxIdentityID" bigint, "BatchID" integer, "Payee" text, "CaseNumber" text,
-               "FamilyID" integer, "ProviderID" integer, "ProviderAPID" text, "PayProvider" boolean, "PayFamily" boolean, "LastName" text, "FirstName" text)
+               "FamilyID" integer, "ProviderID" integer, "ProviderAPID" text, "PayProvider" boolean, "PayFamily" boolean, "LastName" text, "FirstName" text,
+               "BatchDate" timestamp)
 LANGUAGE sql STABLE AS $$
     SELECT v."ProviderCount", v."ProgramCode", v."Units", coalesce(v."RateTypeCode", left(v."RateType", 1)), v."Rate", v."Total", v."ScheduleID",
            to_char(v."StartDate", 'MM/YYYY'), v."ChildID", row_number() OVER (PARTITION BY v."BatchID" ORDER BY v."Payee", v."LastName", v."FirstName", v."ChildID", v."StartDate"),
            count(*) OVER (PARTITION BY v."BatchID"), v."BatchID", v."Payee", v."CaseNumber", v."FamilyID", v."ProviderID", v."ProviderAPID",
-           v."PayWho" = 'Provider', v."PayWho" = 'Family', v."LastName", v."FirstName"
+           v."PayWho" = 'Provider', v."PayWho" = 'Family', v."LastName", v."FirstName", min(v."VoucherDate") OVER (PARTITION BY v."BatchID")
     FROM "srptVoucher"("criDivisionID", "criBatchIDFrom", "criBatchIDTo", "criControlNumberFrom", "criControlNumberTo", "criVoucherIDFrom", "criVoucherIDTo", "criFamilyID", "criChildID", "criProgramID", "criScheduleID", "criProviderID", "criProviderAPID", "criProviderCategory", "criMethodOfPayment", "criSpecialistID", "criInvoiceDate", "criExportBankAccountID", "criDueDate", "criGLObjectCode", "criServiceDateFrom", "criServiceDateTo", "crivoucherDateFrom", "crivoucherDateTo", "criVoid", "criExport", "criDirectDepositExport", "criUserID", "criPayFamily", "criFixedPayments", "criBankAccountID", "criCheckNumberFrom", "criCheckNumberTo", "criPrintedCheck", "criWarrantNumber", "criDataSource") v
     ORDER BY v."BatchID", 10
 $$;
