@@ -315,6 +315,21 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub FamilyCertificatesPrintTheRateTypeOfTheFamilysFee()
+        ' The family's fee schedule row is monthly: each family layout (all children, one a child; standard and Windows) prints it before the fee.
+        OwnFees(0, "21.50", "11.00")
+        Sql(Fill("UPDATE ""tsysFamilyFee"" SET ""RateTypeID"" = 4 WHERE ""FamilyFeeDescriptionID"" = (SELECT ""FamilyFeeSchedule"" FROM ""tblFamily"" WHERE ""FamilyID"" = {Fam})"))
+        For Each layout In {"1", "12"}
+            ChildProviderData.WithOption("CertificateFormat", layout,
+                Sub()
+                    For Each reportFormat In {"1", "2"}
+                        AssertPdf(Report("/Reports/CertificateReport/PrintFamilyCertificate", "EffectiveDate=3/1/2026&DivisionID=1&FamilyID={Fam}&PrintAddress=1&SortBy=4&CalledFrom=1&CertificateID=0&ReportFormat=" & reportFormat), "Monthly:|Kim Kid{T}")
+                    Next
+                End Sub)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SavedCertificateShowsTheFeesOfTheFamilysFeeType()
         ' A family of fee type 1 with a fee schedule of its own: its saved certificate prints the full-time fee alone.
         OwnFees(1, "17.25", "9.75")

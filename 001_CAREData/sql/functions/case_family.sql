@@ -79,13 +79,13 @@ $$;
 CREATE OR REPLACE FUNCTION "spGetFamilyFee"("criFamilyID" integer DEFAULT NULL, "criEffectiveDate" timestamp DEFAULT NULL,
     "criSize" integer DEFAULT NULL, "criIncome" numeric DEFAULT NULL, "criFamilyFeeDescriptionID" integer DEFAULT NULL)
 RETURNS TABLE ("FTFee" numeric, "PTFee" numeric, "HourlyFee" numeric, "Rank" integer, "Percentile" numeric,
-    "FamilyIncome" numeric, "EffectiveDate" timestamp)
+    "FamilyIncome" numeric, "EffectiveDate" timestamp, "RateTypeID" smallint)
 LANGUAGE sql STABLE AS $$
     WITH sched AS (
         SELECT * FROM "tsysFamilyFee" ff
         WHERE coalesce("criFamilyFeeDescriptionID", 0) = 0 OR ff."FamilyFeeDescriptionID" = "criFamilyFeeDescriptionID"
     )
-    SELECT s."FTFee", s."PTFee", s."HourlyFee", s."Rank", s."Percentile", s."FamilyIncome", s."EffectiveDate"
+    SELECT s."FTFee", s."PTFee", s."HourlyFee", s."Rank", s."Percentile", s."FamilyIncome", s."EffectiveDate", s."RateTypeID"
     FROM sched s
     WHERE s."EffectiveDate" = (SELECT max(x."EffectiveDate") FROM sched x WHERE x."EffectiveDate" <= coalesce("criEffectiveDate", localtimestamp))
       AND s."FamilySize" = "criSize" AND s."FamilyIncome" <= coalesce("criIncome", 0)

@@ -1513,7 +1513,8 @@ DO $$ DECLARE a record; BEGIN
             "Image" bytea, "Barcode" text, "CreationDate" timestamp, "FeeRateTypeSpanish" text, "ChildName" text, "ProgramName" text,
             "FamilyFeeEffectiveDate" timestamp, "FaxNumber" text);
     END IF;
-    FOR a IN SELECT * FROM (VALUES (1, 'ChildName', 'text'), (2, 'ProgramName', 'text'), (3, 'FamilyFeeEffectiveDate', 'timestamp'), (4, 'FaxNumber', 'text')) v(i, n, t)
+    FOR a IN SELECT * FROM (VALUES (1, 'ChildName', 'text'), (2, 'ProgramName', 'text'), (3, 'FamilyFeeEffectiveDate', 'timestamp'), (4, 'FaxNumber', 'text'),
+                                   (5, 'FeeRateType', 'text')) v(i, n, t)
              WHERE NOT EXISTS (SELECT 1 FROM pg_attribute WHERE attrelid = '"rptbCertificateLine"'::regclass AND attname = v.n) ORDER BY i LOOP
         EXECUTE format('ALTER TYPE "rptbCertificateLine" ADD ATTRIBUTE %I %s', a.n, a.t);
     END LOOP;
@@ -1522,7 +1523,7 @@ END $$;
 -- Certificate lines: each schedule line (tblScheduleDetail) of the schedules in force on the effective date
 -- (division, family, provider, child: 0 or none for all; a certificate's own schedules, tcertSchedule, with criCertificateID),
 -- with the child, the family (its print address), the provider as payee, the specialist, the agency heading and the
--- certificate's signature and the family's fee in force (FamilyFees_FeeList). Each line ticks the week days of its
+-- certificate's signature and the family's fee in force (FamilyFees_FeeList) with its rate type (spGetFamilyFee). Each line ticks the week days of its
 -- schedule (tlnkScheduleDetailDay, 1 Sunday ... 7 Saturday); a variable line prints its weekly hours as VarHours.
 CREATE OR REPLACE FUNCTION "rptbCertificateLines"(eff timestamp, div double precision, fam double precision, prov double precision,
     kid double precision, cert double precision)
@@ -1545,8 +1546,8 @@ LANGUAGE sql STABLE AS $$
            pr."Address1", pr."Address2", pr."City", pr."State", pr."ZipCode", sp."FirstName" || ' ' || sp."LastName", sp."LastName", sp."FirstName",
            a."AgencyName", a."Address1", a."City" || ', ' || a."State" || ' ' || a."ZipCode", a."Phone", a."Extension",
            (SELECT decode(i."Image", 'base64') FROM "tcertCertificateImage" i WHERE i."CertificateID" = cert AND i."Image" ~ '^[A-Za-z0-9+/=]+$' LIMIT 1),
-           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), NULL::text,
-           c."FirstName" || ' ' || c."LastName", p."ProgramName", h."FamilyFeeEffectiveDate", a."FaxNumber"
+           'S' || s."ScheduleID", (SELECT t."CreationDate" FROM "tcertCertificate" t WHERE t."CertificateID" = cert), frt."RateTypeSpanish",
+           c."FirstName" || ' ' || c."LastName", p."ProgramName", h."FamilyFeeEffectiveDate", a."FaxNumber", frt."RateType"
     FROM "tblSchedule" s
     JOIN "tblScheduleDetail" d ON d."ScheduleID" = s."ScheduleID"
     JOIN "tblChild" c ON c."ChildID" = s."ChildID"
@@ -1558,6 +1559,8 @@ LANGUAGE sql STABLE AS $$
     LEFT JOIN LATERAL "rptbSpecialist"(f."FamilyID") sp ON true
     LEFT JOIN LATERAL "rptbIncomeFee"(f."FamilyID", eff) h ON true
     LEFT JOIN LATERAL (SELECT x.* FROM "FamilyFees_FeeList"(f."FamilyID") x WHERE x."IncomeFeeID" = h."IncomeFeeID") fee ON true
+    LEFT JOIN LATERAL (SELECT t.* FROM "spGetFamilyFee"(h."FamilyID", h."FamilyFeeEffectiveDate", h."Size", h."IncomeTotal", (SELECT g."FamilyFeeDescriptionID"
+                       FROM "sfrmFamilyIncomeFee_GetFamilyFeeSchedule"(h."FamilyID", h."FamilyFeeEffectiveDate") g)) x JOIN "tlkpRateType" t ON t."RateTypeID" = x."RateTypeID") frt ON true
     LEFT JOIN LATERAL (SELECT coalesce(array_agg(dd."DayID"::int), '{}') days FROM "tlnkScheduleDetailDay" dd WHERE dd."ScheduleDetailID" = d."ScheduleDetailID") dy ON true
     CROSS JOIN (SELECT * FROM "tblAgency" ORDER BY "AgencyID" LIMIT 1) a
     WHERE (coalesce(cert, 0) = 0 OR s."ScheduleID" IN (SELECT x."ScheduleID" FROM "tcertSchedule" x WHERE x."CertificateID" = cert))
