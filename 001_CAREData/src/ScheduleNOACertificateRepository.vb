@@ -264,7 +264,7 @@ Public Class ScheduleNOACertificateRepository
             Return 14
         ElseIf (TemplateChoiceId = 11) Then
             Return 15
-        ElseIf (TemplateChoiceId = 12) Then
+        Else ' 12 (the default certificate's Windows layouts), and no or an unknown format, which the reports print as the default
             Return 2
         End If
 

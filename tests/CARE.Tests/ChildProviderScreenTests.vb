@@ -1100,6 +1100,14 @@ Public Class ChildProviderScreenTests
         Assert.DoesNotContain(note, Site.GetPage(tab))
     End Sub
 
+    ''' <summary>With no certificate format set, a new certificate offers the default certificate (type 2), as the reports print one.</summary>
+    <Fact>
+    Public Sub NewCertificateWithoutAFormatOffersTheDefaultCertificate()
+        Dim scheduleID = NewScheduleOfANewChild()
+        ChildProviderData.WithOption("CertificateFormat", "",
+            Sub() Assert.Contains("name=""CertificateReportTypeID"" type=""text"" value=""2""", Site.GetPage("/CaseManagement/Schedule/" & scheduleID & "/NOACertificate/Add")))
+    End Sub
+
     ''' <summary>The other rates tab lists the agency's other rate descriptions in place (DescriptionList).</summary>
     <Fact>
     Public Sub OtherRatesTabListsTheDescriptionsInPlace()
