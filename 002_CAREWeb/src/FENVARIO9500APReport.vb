@@ -63,20 +63,20 @@ Partial Public Class FENVARIO9500APReport
         ' Value is typed Object, so this addition is late-bound and its result depends on the
         ' runtime types of the two values. A numeric prior of 1200 and a current of 300 show a
         ' cumulative of 1500.
-        txtStage2ServicesStateCumulative.Value = txtStage2ServicesStatePrior.Value + txtStage2ServicesStateCurrent.Value
-        txtStage2ServicesFederalCumulative.Value = txtStage2ServicesFederalPrior.Value + txtStage2ServicesFederalCurrent.Value
-        txtStage2TransferFromStage1Cumulative.Value = txtStage2TransferFromStage1Prior.Value + txtStage2TransferFromStage1Current.Value
-        txtStage2NonTransferFromStage1Cumulative.Value = txtStage2NonTransferFromStage1Prior.Value + txtStage2NonTransferFromStage1Current.Value
+        txtStage2ServicesStateCumulative.Value = Fields("Stage2ServicesStatePrior").Value + Fields("Stage2ServicesStateCurrent").Value
+        txtStage2ServicesFederalCumulative.Value = Fields("Stage2ServicesFederalPrior").Value + Fields("Stage2ServicesFederalCurrent").Value
+        txtStage2TransferFromStage1Cumulative.Value = Fields("Stage2TransferFromStage1Prior").Value + Fields("Stage2TransferFromStage1Current").Value
+        txtStage2NonTransferFromStage1Cumulative.Value = Fields("Stage2NonTransferFromStage1Prior").Value + Fields("Stage2NonTransferFromStage1Current").Value
         ' Child counts are added the same way as the payment amounts, so 40 prior and 5 current
         ' give 45.
-        txtStage2PaymentChildrenCumulative.Value = txtStage2PaymentChildrenPrior.Value + txtStage2PaymentChildrenCurrent.Value
-        txtStage2PaymentCumulative.Value = txtStage2PaymentPrior.Value + txtStage2PaymentCurrent.Value
+        txtStage2PaymentChildrenCumulative.Value = Fields("Stage2PaymentChildrenPrior").Value + Fields("Stage2PaymentChildrenCurrent").Value
+        txtStage2PaymentCumulative.Value = Fields("Stage2PaymentPrior").Value + Fields("Stage2PaymentCurrent").Value
         ' Stage 3 has no transfer-from-Stage-1 columns, so it gets four cumulative totals while
         ' Stage 2 gets six.
-        txtStage3ServicesStateCumulative.Value = txtStage3ServicesStatePrior.Value + txtStage3ServicesStateCurrent.Value
-        txtStage3ServicesFederalCumulative.Value = txtStage3ServicesFederalPrior.Value + txtStage3ServicesFederalCurrent.Value
-        txtStage3PaymentCumulative.Value = txtStage3PaymentPrior.Value + txtStage3PaymentCurrent.Value
-        txtStage3PaymentChildrenCumulative.Value = txtStage3PaymentChildrenPrior.Value + txtStage3PaymentChildrenCurrent.Value
+        txtStage3ServicesStateCumulative.Value = Fields("Stage3ServicesStatePrior").Value + Fields("Stage3ServicesStateCurrent").Value
+        txtStage3ServicesFederalCumulative.Value = Fields("Stage3ServicesFederalPrior").Value + Fields("Stage3ServicesFederalCurrent").Value
+        txtStage3PaymentCumulative.Value = Fields("Stage3PaymentPrior").Value + Fields("Stage3PaymentCurrent").Value
+        txtStage3PaymentChildrenCumulative.Value = Fields("Stage3PaymentChildrenPrior").Value + Fields("Stage3PaymentChildrenCurrent").Value
 
     End Sub
 

@@ -529,8 +529,10 @@ Public Class ReportsCTests
         Dim division = Sql("INSERT INTO ""tlkpDivision"" (""Division"", ""ReferenceNumberRequired"", ""Inactive"") VALUES ('Div " & T & "', false, false) RETURNING ""DivisionID""")
         Sql("UPDATE ""tblFamily"" SET ""DivisionID"" = " & division & ", ""Stage1Date"" = '2024-01-01', ""Stage2Date"" = '2025-01-01', ""Stage2Stop"" = '2026-05-31' WHERE ""FamilyID"" = " & Fam)
         ' February's payment (1234.56, one child) is in the fiscal year before March; the child's Stage 2 times out in the third month.
-        AssertPdf(Report("/Reports/FENVARIO9500APReport/DisplayReport", "DivisionID", division.ToString(), "Month", "3", "Year", "2026", "DataSource", "1"),
-                  "3/31", "1234.5600")
+        Dim file = Report("/Reports/FENVARIO9500APReport/DisplayReport", "DivisionID", division.ToString(), "Month", "3", "Year", "2026", "DataSource", "1")
+        AssertPdf(file, "3/31", "1234.5600")
+        ' The cumulative boxes add this record's prior and current: 1234.56 prints as the services and payment priors and as their cumulatives.
+        Assert.Equal(4, RegularExpressions.Regex.Matches(file, "\(1234\.5600\)").Count)
         ' The report's page opens the division's accounting entry.
         Assert.Contains("<h2>Accounting Entry</h2>", CallForm(Site, Site.GetPage("/Reports/FENVARIO9500APReport"), "AccountingEntry", "DivisionID", division.ToString()))
         Assert.Equal("1234.5600,0,1,1,1", Sql("SELECT concat_ws(',', ""Stage2PaymentPrior"", ""Stage2PaymentCurrent"", ""Stage2TransferFromStage1Prior"", " &
