@@ -476,6 +476,22 @@ Public Class FamilyScreenTests
         Assert.Contains("New job", PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id), "FamilyServiceNeed/NeedListContent"))
     End Sub
 
+    ''' <summary>A need whose week schedule line fails to save (a time that is no time) is reported: its Add page comes back
+    ''' with the error, and so does the next page after a copy of it.</summary>
+    <Fact>
+    Public Sub NeedScheduleThatFailsToSaveIsReported()
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
+        Dim id = AddFamily("Bad" & TestData.UniqueText()).ToString()
+        Dim page = Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026",
+                             "Name", "Job", "HasSchedule", "1", "EffectiveDate", "01/05/2026", "RowCount", "1", "Hours1", "8", "StartTime1", "nine", "StopTime1", "17:00")
+        Assert.Contains("<h2>Add service need</h2>", page)
+        Assert.Contains("Error detail:", page)
+        Dim old = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+        PageCalls.CallForm(Site, PageCalls.CallForm(Site, Site.GetPage("/CaseManagement/FamilyServiceNeed/Edit/" & old & "?parentId=" & id), "FamilyServiceNeed/CopyNeed"), "FamilyServiceNeed/CopySchedule",
+                           "OldStopDate", "06/30/2026", "FamilyNeedStatusID", need, "ServiceStartDate", "07/01/2026", "EffectiveDate", "07/01/2026", "Hours_1", "4", "StartTime_1", "nine", "StopTime_1", "13:00")
+        Assert.Contains("Error detail:", Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>

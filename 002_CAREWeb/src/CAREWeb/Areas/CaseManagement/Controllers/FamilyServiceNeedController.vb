@@ -238,6 +238,8 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 Return View("Add", record)
             Catch ex As Exception
                 ProcessSystemError(ex)
+                ViewData("ParentList") = FamilyServiceNeedRepository.ParentsList(parentId)
+                ViewData("NeedList") = CustomNeedList().Content
                 Return View("Add", record)
 
             End Try
@@ -405,6 +407,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 ' the message.
                 Return Json(New With {.result = 1})
             Catch ex As Exception
+                ProcessSystemError(ex)
                 Return Json(New With {.result = 1})
             End Try
         End Function
