@@ -695,6 +695,15 @@ Public Class FamilyScreenTests
         Assert.Equal(lastName.ToUpper() & " 1", Sql("SELECT ""PrimaryLastName"" || ' ' || ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyUniqueID"" = '" & id & "'"))
     End Sub
 
+    ''' <summary>A CARE records file whose family address is a quoted field holding a comma is imported with the address
+    ''' whole and the fields after it in their places.</summary>
+    <Fact>
+    Public Sub CareRecordsImportKeepsAQuotedFieldWithACommaWhole()
+        Dim uid = "Q" & TestData.UniqueText()
+        PostFile("/CaseManagement/UpdateImportCARERecords", "FileLocation", "HF1,""" & uid & """,,,,,,""ANN"",""QUOTED"",,,,,,,,,,,,,,,,""1 MAIN ST, APT 2"","""",SPRINGFIELD,CA,90000,,,,,,,,,FALSE,FALSE,FALSE,,,,,,,FALSE,,,,,,,,,,FALSE,FALSE,FALSE,", "Export", "false")
+        Assert.Equal("1 MAIN ST, APT 2|SPRINGFIELD|CA", Sql("SELECT concat_ws('|', ""Address1"", ""City"", ""State"") FROM ""tblFamily"" WHERE ""FamilyUniqueID"" = '" & uid & "'"))
+    End Sub
+
     ''' <summary>The case file's own tabs save their fields: CalWORKs dates, the family fee's payment plan date and the
     ''' social worker (created on the first save).</summary>
     <Fact>

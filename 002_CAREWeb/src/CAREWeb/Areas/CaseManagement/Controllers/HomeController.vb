@@ -1182,7 +1182,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
                 While memstrdr.Peek <> -1
                     Dim csvData() As String = Nothing
-                    Dim a() As String = memstrdr.ReadLine.ToString.Split(",")
+                    ' A quoted field may hold commas (an address, notes); a blank line reads as one empty field.
+                    Dim csvLine As New FileIO.TextFieldParser(New StringReader(memstrdr.ReadLine)) With {.Delimiters = {","}, .HasFieldsEnclosedInQuotes = True, .TrimWhiteSpace = False}
+                    Dim a() As String = If(csvLine.ReadFields, {""})
 
                     If a(0).IndexOf("H") >= 0 And a.Length >= 1 Then
                         csvData = a
