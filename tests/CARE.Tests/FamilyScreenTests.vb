@@ -683,16 +683,16 @@ Public Class FamilyScreenTests
     End Sub
 
     ''' <summary>The file that the CARE records export gives (a division's families) is imported on the same form: the
-    ''' file names no division, so its family comes in the importing user's.</summary>
+    ''' file names no division, so its family comes in the importing user's; an address with a comma comes whole.</summary>
     <Fact>
     Public Sub CareRecordsExportedAreImportedInTheUsersDivision()
         Dim lastName = "Imp" & TestData.UniqueText()
         Dim division = Regex.Match(Site.Post("/Setup/Division/Create?parentId=0", "Name", lastName, "DivisionCode", "D", "ReferenceNumberRequired", "false", "Inactive", "false"), "/Setup/Division/Edit/(\d+)\?").Groups(1).Value
         Dim id = AddFamily(lastName)
-        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", division, "DivisionTransferDate", "03/01/2026")
+        Site.Post("/CaseManagement/Family/UpdateCaseInformation/" & id, "DivisionID", division, "DivisionTransferDate", "03/01/2026", "Address1", "1 Main St, Apt 2")
         Dim file = Site.Post("/CaseManagement/UpdateImportCARERecords", "Export", "true", "DivisionID", division, "ProgramGroupID", "0", "StartDate", "", "StopDate", "")
         PostFile("/CaseManagement/UpdateImportCARERecords", "FileLocation", file, "Export", "false")
-        Assert.Equal(lastName.ToUpper() & " 1", Sql("SELECT ""PrimaryLastName"" || ' ' || ""DivisionID"" FROM ""tblFamily"" WHERE ""FamilyUniqueID"" = '" & id & "'"))
+        Assert.Equal(lastName.ToUpper() & " 1 1 MAIN ST, APT 2", Sql("SELECT ""PrimaryLastName"" || ' ' || ""DivisionID"" || ' ' || ""Address1"" FROM ""tblFamily"" WHERE ""FamilyUniqueID"" = '" & id & "'"))
     End Sub
 
     ''' <summary>A CARE records file whose family address is a quoted field holding a comma is imported with the address

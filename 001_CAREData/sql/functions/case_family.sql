@@ -463,9 +463,17 @@ LANGUAGE sql STABLE AS $$
     ORDER BY n."FamilyServiceNeedID", c."FamilyServiceNeedContactsID"
 $$;
 
+-- A text as a field of the CARE export: quoted (inner quotes doubled) where it holds a comma or a quote, as the CARE
+-- import reads a quoted field; else as it is.
+CREATE OR REPLACE FUNCTION "csvField"(v text) RETURNS text
+LANGUAGE sql IMMUTABLE AS $$
+    SELECT CASE WHEN v ~ '[,"]' THEN '"' || replace(v, '"', '""') || '"' ELSE v END
+$$;
+
 -- The CARE export of families (Home/UpdateExportCARERecords): one line a record in the layout that the CARE import
 -- (UpdateImportCARERecords) reads back, comma separated, empty for a missing value: HF1 the family (codes for relationship, ethnicity,
--- language, county and termination reason), HF2 its eligibilities, HF3 its need statuses. The caller writes every
+-- language, county and termination reason; a name, address or city quoted by csvField where it holds a comma), HF2 its
+-- eligibilities, HF3 its need statuses. The caller writes every
 -- row of every result set, its columns joined by commas; here each row is a whole line, families first, each
 -- family's records together. Families of the division (0: all) served in the period, with a child scheduled in a
 -- program of the program group when one is given.
@@ -487,14 +495,14 @@ RETURNS TABLE ("Line" text) LANGUAGE sql STABLE AS $$
     lines AS (
         SELECT f."FamilyID", 1 AS kind, 0 AS seq, concat_ws(',', 'HF1', f.uid, coalesce(to_char(f."FirstServedDate", 'MM/DD/YYYY'), ''),
                coalesce(to_char(f."CertStartDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."CertStopDate", 'MM/DD/YYYY'), ''), coalesce(to_char(f."TermDate", 'MM/DD/YYYY'), ''),
-               coalesce(r1."RelationshipCode", ''), coalesce(f."PrimaryFirstName", ''), coalesce(f."PrimaryLastName", ''),
+               coalesce(r1."RelationshipCode", ''), "csvField"(coalesce(f."PrimaryFirstName", '')), "csvField"(coalesce(f."PrimaryLastName", '')),
                coalesce(f."PrimarySSN", ''), coalesce(to_char(f."PrimaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."PrimaryGenderID"::text, ''),
                coalesce(e1."EthnicityCode", ''), coalesce(l1."NativeLanguageCode", ''), coalesce(f."PrimaryHomePhone", ''),
-               coalesce(r2."RelationshipCode", ''), coalesce(f."SecondaryFirstName", ''), coalesce(f."SecondaryLastName", ''),
+               coalesce(r2."RelationshipCode", ''), "csvField"(coalesce(f."SecondaryFirstName", '')), "csvField"(coalesce(f."SecondaryLastName", '')),
                coalesce(f."SecondarySSN", ''), coalesce(to_char(f."SecondaryDOB", 'MM/DD/YYYY'), ''), coalesce(f."SecondaryGenderID"::text, ''),
                coalesce(e2."EthnicityCode", ''), coalesce(l2."NativeLanguageCode", ''), coalesce(f."SecondaryHomePhone", ''),
-               coalesce(f."Address1", ''), coalesce(f."Address2", ''), coalesce(f."City", ''), coalesce(f."State", ''),
-               coalesce(f."ZipCode", ''), coalesce(f."MailAddress1", ''), coalesce(f."MailAddress2", ''), coalesce(f."MailCity", ''),
+               "csvField"(coalesce(f."Address1", '')), "csvField"(coalesce(f."Address2", '')), "csvField"(coalesce(f."City", '')), coalesce(f."State", ''),
+               coalesce(f."ZipCode", ''), "csvField"(coalesce(f."MailAddress1", '')), "csvField"(coalesce(f."MailAddress2", '')), "csvField"(coalesce(f."MailCity", '')),
                coalesce(f."MailState", ''), coalesce(f."MailZipCode", ''), coalesce(f."PrimaryEmailAddress", ''),
                coalesce(f."SecondaryEmailAddress", ''), coalesce(cn."FIPSCountyCode", ''), f."WaiveFee"::text, f."Spanish"::text, f."SingleParent"::text,
                coalesce(f."CaseNumber", ''), coalesce(f."FoodProgramCaseNumber", ''), coalesce(f."CalWORKsID", ''),
