@@ -1040,6 +1040,8 @@ Public Class ChildProviderScreenTests
         Dim selector = Net.WebUtility.HtmlDecode(Regex.Match(edit, "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value)
         Assert.Contains(taskName, Site.GetPage(selector))
         Site.Post(selector.Replace("TaskSelector", "UpdateTasks"), "assigned_tasks", task)
+        ' The selector opened again offers the record's task ticked, so saving it again keeps the task.
+        Assert.Contains("value=""" & task & """ checked=""checked""", Site.GetPage(selector))
         ' The change answers its Edit page (the task list that the page renders on GET is left out of the POST's answer).
         Assert.Contains("<h2>Edit ScheduleCompliance</h2>", Site.Post(screen & "Update/" & id & "?parentId=" & scheduleID, "ScheduleID", scheduleID.ToString(), "DueDate", "05/15/2027", "SpecialistID", specialist, "SubmitFromAdd", "False"))
         Dim taskID = AttendanceFeeData.Scalar("SELECT t.""ScheduleComplianceTaskID"" FROM ""tblScheduleComplianceTask"" t JOIN ""tblScheduleCompliance"" c USING (""ScheduleComplianceID"")

@@ -213,8 +213,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
             ViewData("ScheduleID") = ScheduleID
             ViewData("ScheduleComplianceID") = ScheduleComplianceID
 
-            ViewData("AssignedTasks") = New List(Of ComplianceTask)
-            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks()
+            ' The record's own tasks are offered ticked, so a save keeps them.
+            Dim assignedIDs = ScheduleComplianceRepository.FindComplianceTasks(ScheduleComplianceID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
+            ViewData("AssignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
+            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
 
             Return View()
         End Function
@@ -224,8 +226,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
             ViewData("ScheduleID") = ScheduleID
             ViewData("ScheduleComplianceID") = ScheduleComplianceID
 
-            ViewData("AssignedTasks") = New List(Of ComplianceTask)
-            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks()
+            ' The selector shown again offers the posted tasks ticked, as they are saved.
+            Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
+            ViewData("AssignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
+            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
 
             Dim ScheduleCompliance As New ScheduleCompliance
             Dim assignedTasks As String() = {}
