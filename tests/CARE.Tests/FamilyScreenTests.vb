@@ -601,6 +601,7 @@ Public Class FamilyScreenTests
         Dim edit = PageCalls.CallForm(Site, add, "/Reminders/Create", "SpecialistID", spec, "DueDate", "05/01/2026", "Description", "Documents", "ComplianceEntry", "true")
         Assert.Contains("Please select at least one compliance task.", PageCalls.CallForm(Site, edit, "/Reminders/Update"))
         PageCalls.CallForm(Site, PageCalls.CallForm(Site, edit, "/Reminders/TaskSelector"), "/Reminders/UpdateTasks", "assigned_tasks", task)
+        Assert.Contains("value=""" & task & """ checked=""checked""", PageCalls.CallForm(Site, edit, "/Reminders/TaskSelector"))
         Assert.Contains("The reminder was successfully updated!", PageCalls.CallForm(Site, edit, "/Reminders/Update"))
         Dim page = Site.GetPage(Link(Site.GetPage("/CaseManagement/Family/Reminders/" & id), "/Reminders/Edit"))
         Assert.Contains("<td>" & task & "</td>", Site.GetPage(Link(page, "/Tasks/List")))

@@ -198,8 +198,10 @@ Public Class FamilyReminderController
 
         ViewData("FamilyID") = familyID
         ViewData("FamilyReminderID") = familyReminderID
-        ViewData("AssignedTasks") = New List(Of ComplianceTask)
-        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks()
+        ' The selector shown again offers the posted tasks ticked, as they are saved.
+        Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
+        ViewData("AssignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
+        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
         Dim lFamilyReminder As New FamilyReminder
 
         Dim lAssignedTasks As String() = {}
@@ -238,8 +240,10 @@ Public Class FamilyReminderController
     Public Function TaskSelector(ByVal familyID As Integer, ByVal familyReminderID As Integer?) As ActionResult
         ViewData("FamilyID") = familyID
         ViewData("FamilyReminderID") = familyReminderID
-        ViewData("AssignedTasks") = New List(Of ComplianceTask)
-        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks()
+        ' The reminder's own tasks are offered ticked, so a save keeps them.
+        Dim assignedIDs = _FamilyReminderRepository.FindComplianceTasks(familyReminderID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
+        ViewData("AssignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
+        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
         Return View()
     End Function
 End Class
