@@ -862,6 +862,7 @@ Public Class ChildProviderScreenTests
         Dim selector = Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(Site.GetPage(path & "Edit/" & id & parent), "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value))
         Assert.Contains("value=""" & task.ID & """", selector)
         PageCalls.CallForm(Site, selector, "UpdateTasks", "assigned_tasks", task.ID.ToString())
+        Assert.Contains("value=""" & task.ID & """ checked=""checked""", Site.GetPage(Net.WebUtility.HtmlDecode(Regex.Match(Site.GetPage(path & "Edit/" & id & parent), "href=""([^""]+TaskSelector[^""]+)""").Groups(1).Value)))
         Using db As New CAREEntities
             Dim given = db.ProviderComplianceTasks.Single(Function(t) t.ProviderComplianceID = id)
             Assert.Equal(task.ID, given.ComplianceTaskID)

@@ -370,11 +370,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
             'load data into the viewdata to send to the task selector component
 
             ViewData("providerID") = providerID
-            ' The assigned list always starts empty, even when ProviderComplianceID is given;
-            ' every task from ProviderComplianceTasks is offered as unassigned.
+            ' The record's own tasks (when ProviderComplianceID is given) are offered ticked, so a
+            ' save keeps them; the other tasks from ProviderComplianceTasks are offered unticked.
             ViewData("providerComplianceID") = ProviderComplianceID
-            ViewData("AssignedTasks") = New List(Of ComplianceTask) 'tasks already assigned
-            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks() 'tasks that can be assigned
+            Dim assignedIDs = ProviderReminderRepository.FindComplianceTasks(ProviderComplianceID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
+            ViewData("AssignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList() 'tasks already assigned
+            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList() 'tasks that can be assigned
             Return View()
         End Function
 
@@ -392,11 +393,12 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
     As ActionResult
             'setup view data objects so taskselctor renders with data
             ViewData("providerID") = providerID
-            ' The view data is rebuilt here so the returned TaskSelector view renders the same
-            ' lists as the GET action.
+            ' The view data is rebuilt here so the returned TaskSelector view renders the lists
+            ' as the GET action would after the save: the posted tasks ticked.
             ViewData("providerComplianceID") = ProviderComplianceID
-            ViewData("AssignedTasks") = New List(Of ComplianceTask) 'tasks already assigned
-            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks() 'tasks that can be assigned
+            Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
+            ViewData("AssignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList() 'tasks assigned as posted
+            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList() 'tasks that can be assigned
 
             Dim model As ProviderReminder = New ProviderReminder()
             'get the array of tasks assigned from the form
