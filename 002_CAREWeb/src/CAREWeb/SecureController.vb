@@ -308,7 +308,7 @@ Public Class SecureController
     ''' The disposed flag makes repeated calls harmless, so the context and the base are released
     ''' only once.
     ''' </summary>
-    Protected Overridable Overloads Sub Dispose(ByVal disposing As Boolean)
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
 
         ' Check to see if Dispose has already been called. 
         If Not Me.disposed Then
