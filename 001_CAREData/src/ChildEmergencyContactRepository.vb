@@ -164,9 +164,9 @@ Public Class ChildEmergencyContactRepository
     End Function
 
     Private Sub SetFamilyDivisionID(ChildID As Integer)
-        Dim ChildRecord As Family = Entities.Families.Where(Function(f) f.ID = ChildID).FirstOrDefault
+        Dim ChildRecord As Child = Entities.Children.Include("Family").Where(Function(c) c.ID = ChildID).FirstOrDefault
         ' familyDivisionID keeps its earlier value when no row matches.
-        If ChildRecord IsNot Nothing Then familyDivisionID = ChildRecord.DivisionID
+        If ChildRecord IsNot Nothing Then familyDivisionID = ChildRecord.Family.DivisionID
     End Sub
 
     Function CopyToAllChildren(ChildID As Integer, ChildrenIDs As String) As Boolean
