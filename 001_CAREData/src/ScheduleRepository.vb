@@ -62,7 +62,7 @@ Public Class ScheduleRepository
         Dim child As Child = ChildRepository.Find(record.ChildID)
         Dim family As Family = FamilyRepository.Find(child.FamilyID)
         Dim hasSpecialNeeds As Boolean = ChildSpecialNeedRepository.HasSpecialNeeds(record.ChildID)
-        Dim hasRMRSpecialNeed As Boolean
+        Dim hasRMRSpecialNeed As Boolean = DefaultSpecialNeedOptionOn()
 
         ''' Security check
         If SecurityValidations.CheckDivisionRights(UserID, family.DivisionID, "Add") _

@@ -323,6 +323,20 @@ Public Class ChildProviderScreenTests
         Assert.Equal(2L, CLng(AttendanceFeeData.Scalar("SELECT count(*) FROM ""tblSchedule"" WHERE ""ChildID"" = @p0", childID)))
     End Sub
 
+    ''' <summary>Where DefaultSpecialNeedsRMRCheckBox is on, a schedule made for a child with a special need in effect takes
+    ''' the special-needs RMR multiplier, also when the schedule form names the child (the form leaves the box unticked).</summary>
+    <Fact>
+    Public Sub ScheduleOfAChildWithASpecialNeedTakesTheRMRMultiplierWhereTheOptionSaysSo()
+        Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
+        Dim needID = AttendanceFeeData.Scalar("INSERT INTO ""tlkpSpecialNeed"" (""SpecialNeed"", ""LimitByMaxAge"") VALUES ('Need', false) RETURNING ""SpecialNeedID""")
+        Assert.Contains("successfully added", Site.Post("/CaseManagement/Child/" & childID & "/SpecialNeeds/Create", "SpecialNeedID", needID.ToString(), "StartDate", "01/01/2020", "StopDate", ""))
+        ChildProviderData.WithOption("DefaultSpecialNeedsRMRCheckBox", "1",
+            Sub()
+                Dim scheduleID = ChildProviderData.NewSchedule(Site, childID, ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText()))
+                Assert.True(CBool(AttendanceFeeData.Scalar("SELECT ""SpecialNeedsRMRMultiplier"" FROM ""tblSchedule"" WHERE ""ScheduleID"" = @p0", scheduleID)))
+            End Sub)
+    End Sub
+
     ''' <summary>The schedule page opens the schedule search in place, which finds the schedule; it lists its provider's
     ''' classrooms and generates the child's notice from a template of the category; a new row names its program's fee schedule.</summary>
     <Fact>
