@@ -200,8 +200,9 @@ Public Class FamilyReminderController
         ViewData("FamilyReminderID") = familyReminderID
         ' The selector shown again offers the posted tasks ticked, as they are saved.
         Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
-        ViewData("AssignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
-        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
+        Dim complianceTasks = _CAREDataRepository.FamilyComplianceTasks()
+        ViewData("AssignedTasks") = complianceTasks.Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
+        ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
         Dim lFamilyReminder As New FamilyReminder
 
         Dim lAssignedTasks As String() = {}
@@ -242,8 +243,9 @@ Public Class FamilyReminderController
         ViewData("FamilyReminderID") = familyReminderID
         ' The reminder's own tasks are offered ticked, so a save keeps them.
         Dim assignedIDs = _FamilyReminderRepository.FindComplianceTasks(familyReminderID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
-        ViewData("AssignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
-        ViewData("UnassignedTasks") = _CAREDataRepository.FamilyComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
+        Dim complianceTasks = _CAREDataRepository.FamilyComplianceTasks()
+        ViewData("AssignedTasks") = complianceTasks.Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
+        ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
         Return View()
     End Function
 End Class

@@ -374,8 +374,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
             ' save keeps them; the other tasks from ProviderComplianceTasks are offered unticked.
             ViewData("providerComplianceID") = ProviderComplianceID
             Dim assignedIDs = ProviderReminderRepository.FindComplianceTasks(ProviderComplianceID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
-            ViewData("AssignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList() 'tasks already assigned
-            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList() 'tasks that can be assigned
+            Dim complianceTasks = CAREDataRepository.ProviderComplianceTasks()
+            ViewData("AssignedTasks") = complianceTasks.Where(Function(e) assignedIDs.Contains(e.ID)).ToList() 'tasks already assigned
+            ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList() 'tasks that can be assigned
             Return View()
         End Function
 
@@ -397,8 +398,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
             ' as the GET action would after the save: the posted tasks ticked.
             ViewData("providerComplianceID") = ProviderComplianceID
             Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
-            ViewData("AssignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList() 'tasks assigned as posted
-            ViewData("UnassignedTasks") = CAREDataRepository.ProviderComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList() 'tasks that can be assigned
+            Dim complianceTasks = CAREDataRepository.ProviderComplianceTasks()
+            ViewData("AssignedTasks") = complianceTasks.Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList() 'tasks assigned as posted
+            ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList() 'tasks that can be assigned
 
             Dim model As ProviderReminder = New ProviderReminder()
             'get the array of tasks assigned from the form

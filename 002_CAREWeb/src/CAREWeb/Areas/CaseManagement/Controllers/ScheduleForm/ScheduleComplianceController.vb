@@ -215,8 +215,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
 
             ' The record's own tasks are offered ticked, so a save keeps them.
             Dim assignedIDs = ScheduleComplianceRepository.FindComplianceTasks(ScheduleComplianceID.GetValueOrDefault()).Select(Function(e) e.ComplianceTaskID).ToList()
-            ViewData("AssignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
-            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
+            Dim complianceTasks = CAREDataRepository.ScheduleComplianceTasks()
+            ViewData("AssignedTasks") = complianceTasks.Where(Function(e) assignedIDs.Contains(e.ID)).ToList()
+            ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not assignedIDs.Contains(e.ID)).ToList()
 
             Return View()
         End Function
@@ -228,8 +229,9 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ScheduleForm
 
             ' The selector shown again offers the posted tasks ticked, as they are saved.
             Dim postedIDs = If(form("assigned_tasks"), "").Split(","c)
-            ViewData("AssignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
-            ViewData("UnassignedTasks") = CAREDataRepository.ScheduleComplianceTasks().Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
+            Dim complianceTasks = CAREDataRepository.ScheduleComplianceTasks()
+            ViewData("AssignedTasks") = complianceTasks.Where(Function(e) postedIDs.Contains(e.ID.ToString())).ToList()
+            ViewData("UnassignedTasks") = complianceTasks.Where(Function(e) Not postedIDs.Contains(e.ID.ToString())).ToList()
 
             Dim ScheduleCompliance As New ScheduleCompliance
             Dim assignedTasks As String() = {}
