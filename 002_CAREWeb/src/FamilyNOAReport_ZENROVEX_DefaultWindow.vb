@@ -107,8 +107,8 @@ Partial Public Class FamilyNOAReport_ZENROVEX_DefaultWindow
             txtOtherDistributionDesc.Visible = True
         End If
 
-        'Hide Family Fees field when blank
-        If String.IsNullOrWhiteSpace(Text367.Value) Then
+        'Hide the action justification footer when blank
+        If String.IsNullOrWhiteSpace(Me.Fields("ActionJustification").Value) Then
             Footer5_25.Visible = False
         Else
             Footer5_25.Visible = True

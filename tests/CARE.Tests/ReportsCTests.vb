@@ -463,6 +463,13 @@ Public Class ReportsCTests
         ' The letter (type 6) from its specialist.
         AssertPdf(Post("/Reports/FamilyNOAReport/DisplayReport", "ID", (noa + 1).ToString()), "Dear Pat Fam" & T & ":", "Letter " & T, "Sam Spec" & T)
     End Sub
+    ''' <summary>The window layout (ZENROVEX 6) prints the notice's action justification.</summary>
+    <Fact>
+    Public Sub WindowNoticePrintsTheActionJustification()
+        Dim noa = Sql("SELECT ""FamilyNOAID"" FROM ""tlnkFamilyNOA"" WHERE ""TrackingNumber"" = 'NOA" & T & "' AND ""ReportFormat"" = 1").ToString()
+        Sql("UPDATE ""tlnkFamilyNOA"" SET ""ActionJustification"" = 'Reason " & T & "' WHERE ""FamilyNOAID"" = " & noa)
+        AssertPdf(WithOption("FamilyNOAFormatZENROVEX", "6", Function() Post("/Reports/FamilyNOAReport/DisplayReport", "ID", noa)), "Action Justification", "Reason " & T)
+    End Sub
     ''' <summary>Saves a FENVARIO report's header and accounting over HTTP (division 1, program group 0, the fiscal year of March 2026).</summary>
     Private Sub SaveHeaderAndAccounting(controller As String, ParamArray accounting As String())
         Site.Post("/Reports/" & controller & "/SaveHeader/1", "ProgramGroupID", "0", "AgencyName", "Agency " & T, "County", "County " & T)
