@@ -57,9 +57,9 @@ Public Class IncomeCalculationSheetReport
             lblSMI.Visible = False
         End If
 
-        ' This block must stay after the fee-type and state-median blocks, because the visibility
-        ' it sets overrides theirs. IncomeAssessment 1 shows the family fee panel, 2 shows the
-        ' food program panel, and any other value shows both.
+        ' This block must stay after the fee-type and state-median blocks, because code 2 hides
+        ' what they show. IncomeAssessment 1 shows the family fee panel (its fees as the fee type
+        ' sets them), 2 shows the food program panel, and any other value shows both.
         Select Case txtIncomeAssessment.Value
             Case 1
                 lblFamilyFees.Visible = True
@@ -70,10 +70,6 @@ Public Class IncomeCalculationSheetReport
                 txtRank.Visible = True
                 lblPercentile.Visible = True
                 txtPercentile.Visible = True
-                lblFullTimeFee.Visible = True
-                txtFullTimeFee.Visible = True
-                lblPartTimeFee.Visible = True
-                txtPartTimeFee.Visible = True
                 chkWaiveFee.Visible = True
                 lblIncomeTotal.Visible = True
                 txtIncomeTotal.Visible = True
@@ -141,10 +137,6 @@ Public Class IncomeCalculationSheetReport
                 txtRank.Visible = True
                 lblPercentile.Visible = True
                 txtPercentile.Visible = True
-                lblFullTimeFee.Visible = True
-                txtFullTimeFee.Visible = True
-                lblPartTimeFee.Visible = True
-                txtPartTimeFee.Visible = True
                 chkWaiveFee.Visible = True
                 lblIncomeTotal.Visible = True
                 txtIncomeTotal.Visible = True

@@ -236,6 +236,18 @@ Public Class ReportsDTests
         AssertPdf(Encoding.UTF8.GetString(Site.FetchBytes(Site.Cookies, "/Reports/IncomeCalculationSheetReport/DisplayReport2?incomeFeeID=" & income, Nothing)), texts)
     End Sub
 
+    ''' <summary>The sheet shows the fee of the family's fee type (1 full time, 2 part time) under the family fee panel (income assessment 1) and under both panels (0).</summary>
+    <Theory>
+    <InlineData(1, 1, "Full Time Fee:", "Part Time Fee:")>
+    <InlineData(2, 0, "Part Time Fee:", "Full Time Fee:")>
+    Public Sub IncomeCalculationSheetShowsTheFeeOfTheFeeType(feeType As Integer, assessment As Integer, shown As String, hidden As String)
+        Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
+        Sql("UPDATE ""tblFamilyIncomeFeeHistory"" SET ""FamilyFeeType"" = " & feeType & ", ""IncomeAssessment"" = " & assessment & " WHERE ""IncomeFeeID"" = " & income)
+        Dim file = Report("/Reports/IncomeCalculationSheetReport/DisplayReport", "IncomeFeeID=" & income)
+        AssertPdf(file, shown)
+        Assert.DoesNotContain("(" & hidden & ")", file)
+    End Sub
+
     <Fact>
     Public Sub TheIncomeRecordsPageLinksItsCalculationSheet()
         Dim income = Sql("SELECT max(""IncomeFeeID"") FROM ""tblFamilyIncomeFeeHistory"" WHERE ""FamilyID"" = " & Fam).ToString()
