@@ -44,8 +44,8 @@ Public Class ProviderNOAReport_Template
         Me.txtRequestForDocumentation = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
         Me.Label24 = New GrapeCity.ActiveReports.SectionReportModel.Label()
         Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
-        Me.Text12 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
-        Me.Text13 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Text12 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.Text13 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
         Me.Line16 = New GrapeCity.ActiveReports.SectionReportModel.Line()
         Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
         Me.lblTitle = New GrapeCity.ActiveReports.SectionReportModel.Label()
@@ -363,7 +363,7 @@ Public Class ProviderNOAReport_Template
         Me.Text12.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: bold; te" &
     "xt-align: left"
         Me.Text12.Tag = ""
-        Me.Text12.Text = "=Now()"
+        Me.Text12.FormatString = "{RunDateTime:M/d/yyyy h:mm tt}"
         Me.Text12.Top = 0.08333334!
         Me.Text12.Width = 3.166667!
         '
@@ -375,7 +375,7 @@ Public Class ProviderNOAReport_Template
         Me.Text13.Style = "color: Black; font-family: Times New Roman; font-size: 8pt; font-weight: bold; te" &
     "xt-align: right"
         Me.Text13.Tag = ""
-        Me.Text13.Text = "=""Page "" & [Page] & "" of "" & [Pages]"
+        Me.Text13.FormatString = "Page {PageNumber} of {PageCount}"
         Me.Text13.Top = 0.08333334!
         Me.Text13.Width = 3.166667!
         '
@@ -547,7 +547,7 @@ Public Class ProviderNOAReport_Template
     Friend WithEvents Line14 As GrapeCity.ActiveReports.SectionReportModel.Line
     Friend WithEvents Line15 As GrapeCity.ActiveReports.SectionReportModel.Line
     Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
-    Friend WithEvents Text12 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Friend WithEvents Text13 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Friend WithEvents Text12 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Friend WithEvents Text13 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
     Friend WithEvents Line16 As GrapeCity.ActiveReports.SectionReportModel.Line
 End Class

@@ -74,6 +74,20 @@ Public Class ReportTests
     End Sub
 
     <Fact>
+    Public Sub ProviderNOATemplateListingFooterPrintsThePageAndDate()
+        Dim ds As New DataSet()
+        Dim t = Table(ds, "ProviderNOATemplateID", "TemplateType", "NOAText", "Spanish", "NOA", "NOATermination", "Certificate", "RequestForDocumentation")
+        t.Rows.Add("1", "Letter", "Dear provider", "0", "-1", "0", "0", "0")
+
+        Dim text = PdfText(New CAREWeb.ProviderNOAReport_Template() With {.DataSource = ds, .DataMember = "TableName"})
+
+        ' The footer's run date and page number, not their formulas.
+        Assert.Contains("Page 1 of 1", text)
+        Assert.Contains(text, Function(s) s.StartsWith(Date.Now.ToString("M/d/yyyy ")))
+        Assert.DoesNotContain(text, Function(s) s.Contains("Now()") OrElse s.Contains("[Page]"))
+    End Sub
+
+    <Fact>
     Public Sub NameDiscrepancyGroupHeaderChangesWithTheSpecialist()
         Dim ds As New DataSet()
         Dim t = Table(ds, "CARESpecialistName", "FamilyID", "PrimaryParentName", "CaseNumber", "PID", "ParticipantName", "LRSCaseNumber", "LRSPID", "ExceptionType")
