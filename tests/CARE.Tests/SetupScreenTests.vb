@@ -540,6 +540,21 @@ Public Class SetupScreenTests
         Assert.Equal("sig", AttendanceFeeData.Scalar("SELECT encode(""Signature1"", 'escape') FROM ""tblAgencyImage"" WHERE ""AgencyID"" = @p0", id))
     End Sub
 
+    ''' <summary>An agency that the database refuses (no name; a county ID that is no county) is reported on Create and on Update, not shown as saved.</summary>
+    <Fact>
+    Public Sub AgencyTheDatabaseRefusesIsReportedNotShownAsSaved()
+        Dim page = PostWithFiles(Site.GetPage("/Setup/Agency/Add"), "/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", "", "Inactive", "false")
+        Assert.Contains("Error detail:", page)
+        Assert.DoesNotContain("successfully created", page)
+        Dim name = "Agency " & DateTime.Now.ToString("HHmmssfff")
+        PostWithFiles(Site.GetPage("/Setup/Agency/Add"), "/Setup/Agency/Create", Nothing, "AgencyID", "0", "Name", name, "Inactive", "false")
+        Dim id = Regex.Match(Site.GetPage("/Setup/Agency"), "<td>" & name & "</td>.*?/Setup/Agency/Edit/(\d+)\?", RegexOptions.Singleline).Groups(1).Value
+        page = PostWithFiles(Site.GetPage("/Setup/Agency/Edit/" & id), "/Setup/Agency/Update/" & id, Nothing, "AgencyID", id, "Name", name, "FIPSCountyID", "999999", "Inactive", "false")
+        Assert.Contains("Error detail:", page)
+        Assert.DoesNotContain("successfully updated", page)
+        Assert.Contains("successfully deleted", Site.Post("/Setup/Agency/Delete/" & id))
+    End Sub
+
     ''' <summary>Posts the agency form as its page sends it (multipart): the fields, the logo's text (or no file) in its first upload and no other files.</summary>
     Private Function PostWithFiles(page As String, path As String, logo As String, ParamArray fields As String()) As String
         Dim boundary = "care" & Guid.NewGuid().ToString("N")

@@ -210,7 +210,7 @@ Public Class AgencyController
         'Try to create a new record
         Try
             ' Every outcome redirects to Index. Validation errors are recorded through
-            ' ProcessValidationErrors first.
+            ' ProcessValidationErrors first, and any other error through ProcessSystemError.
             createdEntity = RepositoryInterface.Create(createdEntity)
             Return RedirectToAction("Index")
         Catch ex As ModelValidation.ModelValidationException
@@ -218,6 +218,7 @@ Public Class AgencyController
             ProcessValidationErrors(ex, PrimaryRepository)
             Return RedirectToAction("Index")
         Catch ex As Exception
+            ProcessSystemError(ex)
             Return RedirectToAction("Index")
         End Try
 
@@ -310,6 +311,7 @@ Public Class AgencyController
             ProcessValidationErrors(ex, PrimaryRepository)
             Return RedirectToAction("Index")
         Catch ex As Exception
+            ProcessSystemError(ex)
             Return RedirectToAction("Index")
         End Try
 
