@@ -358,6 +358,20 @@ Public Class ReportsBTests
     End Sub
 
     <Fact>
+    Public Sub SpanishCertificatesOfTheTypesWithoutASpanishLayoutPrintTheirLayout()
+        ' Types 12 to 15 have no Spanish layout: a saved Spanish certificate of each prints the type's layout on the provider NOA page.
+        ' (The layout of type 14 reads the provider type's code.)
+        Own()
+        Sql("WITH t AS (INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Home " & T & "', '02', false) RETURNING ""ProviderTypeID"") " &
+            "UPDATE ""tblProvider"" SET ""ProviderTypeID"" = (SELECT ""ProviderTypeID"" FROM t) WHERE ""ProviderID"" = " & Prov)
+        Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)
+        For Each type In {12, 13, 14, 15}
+            Sql("UPDATE ""tcertCertificate"" SET ""Spanish"" = true, ""Amendment"" = false, ""Type"" = " & type & " WHERE ""CertificateID"" = " & certificate)
+            AssertPdf(Report("/Reports/ProviderNOAReport/DisplayReportSingle", "CertificateID=" & certificate), "Kim Kid{T}")
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SpanishAmendmentPrintsEachScheduleBoxOnce()
         ' The Bananas amendment in Spanish (type 9): the schedule line's boxes print once, none twice at its place.
         Dim certificate = Sql("SELECT max(""CertificateID"") FROM ""tcertSchedule"" WHERE ""ChildID"" = " & Kid)

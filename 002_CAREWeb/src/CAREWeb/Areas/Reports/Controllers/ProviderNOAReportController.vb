@@ -353,6 +353,18 @@ Public Class ProviderNOAReportController
                 Case 11
                     Report = New CertificateReport_TALREVAN_Spanish
                     StoredProcedureName = "srptCertificate_TALREVAN_CAREnet"
+                Case 12
+                    Report = New CertificateReport_GARNEVIA
+                    StoredProcedureName = "srptCertificate_Default_obvoToRenroRio"
+                Case 13
+                    Report = New CertificateReport_AldeRo
+                    StoredProcedureName = "srptCertificate_AldeRo"
+                Case 14
+                    Report = New CertificateReport_Belvolin
+                    StoredProcedureName = "srptCertificate_WellaTec"
+                Case 15
+                    Report = New CertificateReport_ZenvoTra
+                    StoredProcedureName = "srptCertificate_ZenvoTra"
             End Select
         End If
 
