@@ -407,6 +407,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
       Parameters.Add(New SqlParameter("@criCertStartTo", DefaultIfEmpty(FixDataType(form("CertStartDateTo"), SqlDbType.Date), DBNull.Value)))
       Parameters.Add(New SqlParameter("@criCertStopFrom", DefaultIfEmpty(FixDataType(form("CertStopDateFrom"), SqlDbType.Date), DBNull.Value)))
       Parameters.Add(New SqlParameter("@criCertStopTo", DefaultIfEmpty(FixDataType(form("CertStopDateTo"), SqlDbType.Date), DBNull.Value)))
+      Parameters.Add(New SqlParameter("@criZipCodeGroupID", DefaultIfEmpty(FixDataType(form("ZipCodeGroupID"), SqlDbType.Int), 0)))
 
 
       Dim familyTermShow As Byte = 0
@@ -448,6 +449,8 @@ Namespace CAREWeb.Areas.Reports.Controllers
       Parameters.Add(New SqlParameter("@criAgencyOwnedCenter", DefaultIfEmpty(FixDataType(form("AgencyOwnedCenter"), SqlDbType.Int), 0)))
       Parameters.Add(New SqlParameter("@criChildAgeFrom", DefaultIfEmpty(FixDataType(form("ChildAgeFrom"), SqlDbType.Decimal), DBNull.Value)))
       Parameters.Add(New SqlParameter("@criChildAgeTo", DefaultIfEmpty(FixDataType(form("ChildAgeTo"), SqlDbType.Decimal), DBNull.Value)))
+      Parameters.Add(New SqlParameter("@criEnrolledStartDate", DefaultIfEmpty(FixDataType(form("EnrolledStartDate"), SqlDbType.Date), DBNull.Value)))
+      Parameters.Add(New SqlParameter("@criEnrolledStopDate", DefaultIfEmpty(FixDataType(form("EnrolledStopDate"), SqlDbType.Date), DBNull.Value)))
 
       Dim childTermShow As Byte = 0
       Select Case Convert.ToByte(form("ChildTermShow"))
@@ -482,6 +485,11 @@ Namespace CAREWeb.Areas.Reports.Controllers
       Parameters.Add(New SqlParameter("@criSortBy", GetCheckboxValue(form("SortByRank"))))
       Parameters.Add(New SqlParameter("@criReportFormat", DefaultIfEmpty(FixDataType(form("ReportFormat"), SqlDbType.Int), 1)))
       Parameters.Add(New SqlParameter("@criUseMainAddress", DefaultIfEmpty(FixDataType(form("UseMainAddress"), SqlDbType.Int), 1)))
+      If form("isExcelExport") IsNot Nothing Then
+        Parameters.Add(New SqlParameter("@criExport", 1))
+      Else
+        Parameters.Add(New SqlParameter("@criExport", 0))
+      End If
 
 
       ' The report's flags, under the names the family layout reads (as DisplayReport passes them).
