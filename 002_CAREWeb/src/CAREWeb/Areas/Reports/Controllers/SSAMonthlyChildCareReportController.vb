@@ -473,7 +473,7 @@ Namespace CAREWeb.Areas.Reports.Controllers
 
             ' Unlike DisplayReport, both switches here follow the posted checkboxes.
             ChildSearchCriteria.Add(New SqlClient.SqlParameter("_ShowChildren", GetCheckboxValue(form("ShowChildren"))))
-            ChildSearchCriteria.Add(New SqlClient.SqlParameter("_ShowSchedule", GetCheckboxValue(form("ShowSchedules"))))
+            ChildSearchCriteria.Add(New SqlClient.SqlParameter("_ShowSchedules", GetCheckboxValue(form("ShowSchedules"))))
 
             Parameters = SSAMonthlyChildCareSearchCriteria.ToArray
             AdditionalParameters = ChildSearchCriteria.ToArray
