@@ -811,7 +811,7 @@ Public Class ChildRepository
         If IsNumeric(gradeLevelID) Then
             CountyCELinSchoolAge = Integer.Parse(gradeLevelID)
         End If
-        Entities.CountyCELinsChild(familyID, _
+        Return Entities.CountyCELinsChild(familyID, _
                                        childId, _
                                        FirstName, _
                                        LastName, _

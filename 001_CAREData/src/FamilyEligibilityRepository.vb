@@ -195,7 +195,7 @@ Public Class FamilyEligibilityRepository
     End Function
 
     Public Function CountyCELinsFamilyEligibility(familyID As Integer, EligibilityCode As String) As Integer
-        Entities.CountyCELinsFamilyEligibility(familyID, EligibilityCode)
+        Return Entities.CountyCELinsFamilyEligibility(familyID, EligibilityCode)
     End Function
 
     Public Function DoesFamilyEligibilityExist(FamilyEligibilityID As Integer, EligibilityID As Integer, StartDate As Date?, StopDate As Date?, FamilyID As Integer) As Boolean

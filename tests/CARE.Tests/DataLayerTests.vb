@@ -125,6 +125,19 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
+    Public Sub EListInsertFunctionsGiveTheRowsTheyAdd()
+        ' The E-List import's eligibility and child functions, as the repositories run them: each gives its function's count.
+        Dim data As New AttendanceFeeData()
+        Dim code = TestData.UniqueText().Substring(0, 8), logon = TestData.NewUser()
+        AttendanceFeeData.Execute("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('E-List eligibility', @p0)", code)
+        Using db As New CAREEntities
+            Assert.Equal(1, New FamilyEligibilityRepository(db, logon).CountyCELinsFamilyEligibility(data.FamilyID, code))
+            Assert.Equal(1, New ChildRepository(db, logon).CountyCELinsChild(data.FamilyID, TestData.NextID("ChildID"), "Cody", "Child", New Date(2021, 5, 6),
+                                                                            False, Nothing, False, False, False, False, Nothing, Nothing, ""))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DatabaseUtilitiesReturnsMinusOneWhenTheProcedureFails()
         Dim utilities As New DatabaseUtilities()
         Assert.Equal(0, utilities.ExecuteProcedure("spSetUserContextInfo", New SqlParameter("@criUserID", 1)))
