@@ -56,29 +56,29 @@ Public Class ProviderClassroomTeacherScheduleRepository
     End Function
 
     ''' <summary>
-    ''' Copies one day's times and hours to every other weekday, then returns the total hours of
-    ''' the schedules that existed before the copy.
+    ''' Copies one day's times and hours to every other weekday, into the weekday's row where it has
+    ''' one, then returns the total hours of the schedules that existed before the copy, as they stand after it.
     ''' </summary>
     Public Function CopyDay(ByVal TeacherID As Integer, ByVal StartTime As Nullable(Of DateTime), ByVal StopTime As Nullable(Of DateTime),
                      Day As Byte, Hours As Nullable(Of Decimal)) As Decimal
         ' This is read before the inserts below, so the new rows are not part of the returned
-        ' total.
+        ' total, while the rows updated below are, with their copied hours.
         Dim TeacherSchedules As List(Of TeacherSchedule) = Me.List(TeacherID)
         Dim newTeacherSchedule As TeacherSchedule
 
         CopyDay = 0
 
         ' Days 2 through 6 are the weekday range, and the source day is skipped. For example,
-        ' Day = 3 creates rows for 2, 4, 5 and 6, while a Day outside 2–6 creates all five.
+        ' Day = 3 fills rows for 2, 4, 5 and 6, while a Day outside 2–6 fills all five.
         For DayNumber As Integer = 2 To 6
             If DayNumber <> Day Then
-                newTeacherSchedule = New TeacherSchedule()
+                newTeacherSchedule = If(TeacherSchedules.FirstOrDefault(Function(s) s.Day = DayNumber), New TeacherSchedule())
                 newTeacherSchedule.TeacherID = TeacherID
                 newTeacherSchedule.StartTime = StartTime
                 newTeacherSchedule.StopTime = StopTime
                 newTeacherSchedule.Hours = Hours
                 newTeacherSchedule.Day = DayNumber
-                Me.Create(newTeacherSchedule)
+                If newTeacherSchedule.ID = 0 Then Me.Create(newTeacherSchedule) Else Me.Update(newTeacherSchedule)
             End If
         Next
 

@@ -197,7 +197,7 @@ Public Class ChildProviderScreenTests
         Next
     End Sub
 
-    ''' <summary>A teacher is added to the provider's classroom and edited (a stop date before its start refused), its Monday copied to the week's other weekdays, and the teacher deleted.</summary>
+    ''' <summary>A teacher is added to the provider's classroom and edited (a stop date before its start refused), its Monday copied to the week's other weekdays (twice: the second copy fills the rows of the first), and the teacher deleted.</summary>
     <Fact>
     Public Sub TeacherIsAddedToAClassroomAndItsDayCopiedToTheWeek()
         Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
@@ -221,8 +221,11 @@ Public Class ChildProviderScreenTests
         Dim schedule = "/CaseManagement/ProviderClassroomTeacherSchedule/"
         Site.Post(schedule & "Create?parentId=" & teacherID, "TeacherID", teacherID.ToString(), "Day", "2", "StartTime", "01/01/1900 08:00",
                   "StopTime", "01/01/1900 14:00", "Hours", "6")
-        Site.GetPage(schedule & "CopyDay?TeacherID=" & teacherID & "&StartTime=01/01/1900%2008:00&StopTime=01/01/1900%2014:00&Day=2&Hours=6")
-        Assert.Contains("""weeklyHours"":30", Site.GetPage(schedule & "updateHours?parentId=" & teacherID))
+        For Each copy In {1, 2}
+            ' Copied again, each weekday keeps its one row, so the week stays at five days of 6 hours.
+            Site.GetPage(schedule & "CopyDay?TeacherID=" & teacherID & "&StartTime=01/01/1900%2008:00&StopTime=01/01/1900%2014:00&Day=2&Hours=6")
+            Assert.Contains("""weeklyHours"":30.", Site.GetPage(schedule & "updateHours?parentId=" & teacherID))
+        Next
         Assert.Contains("The teacher record was successfully deleted.", Site.Post(teachers & "Delete/" & teacherID))
         Assert.DoesNotContain(teacher, Site.GetPage(teachers & "List"))
     End Sub
