@@ -806,7 +806,7 @@ Public Class AttendanceEntryRepository
             ChildAbsenceRepository = CAREDataRepository.ChildAbsenceRepository(0)
         End If
         maxSystemBestInterestDays = ChildAbsenceRepository.MaxBestInterestSysOpt()
-        If absence IsNot Nothing AndAlso Trim(absence.Code) = "BI" AndAlso Not IsNothing(maxSystemBestInterestDays) Then
+        If absence IsNot Nothing AndAlso Trim(absence.Code) = "BI" AndAlso Not IsNothing(DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("MaximumBestInterestDays"), Nothing)) Then
             totalBestInterestDays = (Entities.AttendanceEntry_ValidateBestInterest(ChildID, AbsenceDate, AbsenceTypeID, View)).FirstOrDefault
             If totalBestInterestDays > maxSystemBestInterestDays Then
                 approve = False
@@ -828,7 +828,7 @@ Public Class AttendanceEntryRepository
             ChildAbsenceRepository = CAREDataRepository.ChildAbsenceRepository(0)
         End If
         maxUnexcusedDays = ChildAbsenceRepository.MaxUnexcusedDaysSysOpt()
-        If absence IsNot Nothing AndAlso Trim(absence.Code) = "UP" AndAlso Not IsNothing(maxUnexcusedDays) Then
+        If absence IsNot Nothing AndAlso Trim(absence.Code) = "UP" AndAlso Not IsNothing(DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("MaximumUnexcusedDays"), Nothing)) Then
             total = (Entities.AttendanceEntry_ValidateUnexcused(ChildID, AbsenceDate, AbsenceTypeID)).FirstOrDefault
             If total > maxUnexcusedDays Then
                 approve = False

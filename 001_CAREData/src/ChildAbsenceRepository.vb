@@ -499,7 +499,7 @@ Public Class ChildAbsenceRepository
         Dim IsValid = True
 
         ' Trim lets a padded code still match "BI".
-        If CBool(AbsencesType IsNot Nothing) AndAlso Trim(AbsencesType.Code) = "BI" AndAlso IsNothing(MaxBestInterestDays) = False Then
+        If CBool(AbsencesType IsNot Nothing) AndAlso Trim(AbsencesType.Code) = "BI" AndAlso IsNothing(DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("MaximumBestInterestDays"), Nothing)) = False Then
             AbsenceCount = Entities.ChildAbsence_ValidateBestInterest(ChildAbsenceTypeID, ChildID, StartDate, StopDate, AbsenceTypeID).FirstOrDefault.Value
             ' A count equal to the maximum is still valid. Only a count above it fails.
             If AbsenceCount > MaxBestInterestDays Then
@@ -520,7 +520,7 @@ Public Class ChildAbsenceRepository
         MaxUnexcusedDays = MaxUnexcusedDaysSysOpt()
         Dim IsValid = True
 
-        If CBool(AbsencesType IsNot Nothing) AndAlso Trim(AbsencesType.Code) = "UP" AndAlso IsNothing(MaxUnexcusedDays) = False Then
+        If CBool(AbsencesType IsNot Nothing) AndAlso Trim(AbsencesType.Code) = "UP" AndAlso IsNothing(DefaultIfEmpty(New DatabaseUtilities(Entities.Connection).GetSystemOption("MaximumUnexcusedDays"), Nothing)) = False Then
             AbsenceCount = Entities.ChildAbsence_ValidateUnexcused(ChildAbsenceTypeID, ChildID, StartDate, StopDate, AbsenceTypeID).FirstOrDefault.Value
 
             ' A count equal to the maximum is still valid. Only a count above it fails.

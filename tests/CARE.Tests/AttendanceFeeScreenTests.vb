@@ -88,6 +88,8 @@ Public Class AttendanceFeeScreenTests
         Dim up = AttendanceFeeData.Scalar("INSERT INTO ""tlkpAbsenceType"" (""AbsenceType"",""AbsenceTypeCode"",""Excused"",""AbsenceTypeInactive"") VALUES ('Unexcused','UP',false,false) RETURNING ""AbsenceTypeID""")
         Dim check = Site.GetPage($"/AttendanceTracking/AttendanceEntry/ValidateAbsence?ChildID={d.ChildID}&AbsenceTypeID={up}&AbsenceDate=03/05/2025&View=1")
         Assert.Contains("""unexcusedIsValid"":""False"",""maxUnexcused"":""0"",""currUnexcused"":""1""", check)
+        ' With no maximum set, the unexcused days are not limited.
+        ChildProviderData.WithOption("MaximumUnexcusedDays", "", Sub() Assert.Contains("""unexcusedIsValid"":""True""", Site.GetPage($"/AttendanceTracking/AttendanceEntry/ValidateAbsence?ChildID={d.ChildID}&AbsenceTypeID={up}&AbsenceDate=03/05/2025&View=1")))
     End Sub
 
     <Fact>

@@ -568,7 +568,7 @@ Public Class ChildProviderScreenTests
         Assert.Contains(If(fields.Contains("{d}"), digits, unique), Site.GetPage("/CaseManagement/" & fill(tab)))
     End Sub
 
-    ''' <summary>Best-interest absence days are counted in the fiscal year against the maximum option.</summary>
+    ''' <summary>Best-interest absence days are counted in the fiscal year against the maximum option, and not limited while the option is not set.</summary>
     <Fact>
     Public Sub AbsenceValidationCountsBestInterestDaysAgainstTheMaximum()
         Dim childID = ChildProviderData.NewChild(Site, ChildProviderData.NewFamily(), "Kid" & TestData.UniqueText())
@@ -598,6 +598,8 @@ Public Class ChildProviderScreenTests
                 Assert.Contains("""IsValidBestInterest"":""True""", check("01/06/2027"))
                 Assert.Contains("""IsValidBestInterest"":""False""", check("01/07/2027"))
             End Sub)
+        ' With no maximum set, the best interest days are not limited.
+        ChildProviderData.WithOption("MaximumBestInterestDays", "", Sub() Assert.Contains("""IsValidBestInterest"":""True""", check("01/07/2027")))
     End Sub
 
     ''' <summary>Paid non-operational days in the projection year beyond the maximum are refused by date, and a
