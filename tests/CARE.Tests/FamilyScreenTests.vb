@@ -492,6 +492,17 @@ Public Class FamilyScreenTests
         Assert.Contains("Error detail:", Site.GetPage("/CaseManagement/Family/ServiceNeed/" & id))
     End Sub
 
+    ''' <summary>A need whose contact fails to save (a type that is no number) is reported, not shown as created.</summary>
+    <Fact>
+    Public Sub NeedContactThatFailsToSaveIsReported()
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Employed', 'E', false) RETURNING ""NeedStatusID""").ToString()
+        Dim id = AddFamily("Bad" & TestData.UniqueText()).ToString()
+        Dim page = Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "Employment", "1", "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026",
+                             "Name", "Job", "ContactRowCount", "1", "ContactName1", "Boss", "ContactTypeID1", "x", "PhoneNumber1", "5551112222")
+        Assert.DoesNotContain("successfully created", page)
+        Assert.Contains("Error detail:", page)
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>

@@ -432,7 +432,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                     End If
                 Next
             Catch ex As Exception
-
+                Throw
             End Try
         End Sub
         Public Sub SaveScheduleInfo(ByVal scheduleID As Integer, ByVal FamilyServiceNeedID As Integer, ByVal form As System.Web.Mvc.FormCollection, ByVal isCopy As Integer, ByVal Mode As String)
