@@ -503,6 +503,24 @@ Public Class FamilyScreenTests
         Assert.Contains("Error detail:", page)
     End Sub
 
+    ''' <summary>With the all-needs setting on (AllowNeedScheduleForAllNeeds 1), a need neither for school nor for employment
+    ''' takes the contact posted with its update, as it does with its create.</summary>
+    <Fact>
+    Public Sub AnyNeedTakesItsContactOnUpdateWithTheAllNeedsSetting()
+        Dim need = Sql("INSERT INTO ""tlkpNeedStatus"" (""NeedStatus"", ""NeedStatusCode"", ""Inactive"") VALUES ('Seeking', 'S', false) RETURNING ""NeedStatusID""").ToString()
+        Dim id = AddFamily("All" & TestData.UniqueText()).ToString()
+        Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '1' WHERE ""OptionName"" = 'AllowNeedScheduleForAllNeeds'")
+        Try
+            Site.Post("/CaseManagement/FamilyServiceNeed/Create?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Search")
+            Dim needID = Sql("SELECT ""FamilyServiceNeedID"" FROM ""tblFamilyServiceNeed"" WHERE ""FamilyID"" = " & id).ToString()
+            Site.Post("/CaseManagement/FamilyServiceNeed/Update/" & needID & "?parentId=" & id, "FamilyID", id, "NeedStatusID", need, "FamilyMemberID", "1", "ServiceStartDate", "01/05/2026", "Name", "Search",
+                      "ContactRowCount", "1", "ContactName1", "Boss Dee", "ContactTypeID1", "1", "PhoneNumber1", "5551112222")
+            Assert.Equal("Boss Dee", Sql("SELECT ""ContactName"" FROM ""tlnkFamilyServiceNeedContacts"" WHERE ""FamilyServiceNeedID"" = " & needID))
+        Finally
+            Sql("UPDATE ""tlkpOption"" SET ""OptionValue"" = '0' WHERE ""OptionName"" = 'AllowNeedScheduleForAllNeeds'")
+        End Try
+    End Sub
+
     ''' <summary>A notice's appeal date falls the DaysPastNOAAppealDate option's days after its date, and a new notice's
     ''' effective date the DaysPastNOAEffectiveDate option's days after today.</summary>
     <Fact>

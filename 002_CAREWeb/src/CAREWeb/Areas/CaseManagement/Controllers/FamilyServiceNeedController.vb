@@ -284,7 +284,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
                 record = RepositoryInterface.Update(DirectCast(record, CAREData.FamilyServiceNeed))
                 ' EditedFamilyServiceNeed is the instance BindModel filled, so these flags are the
                 ' posted values. Update saves only contacts here and leaves schedules alone.
-                If record.ID > 0 And (EditedFamilyServiceNeed.School Or EditedFamilyServiceNeed.Employment) Then
+                If record.ID > 0 And (EditedFamilyServiceNeed.School Or EditedFamilyServiceNeed.Employment Or FamilyServiceNeedRepository.AllowNeedScheduleForAllNeeds = 1) Then
                     SaveContactInfo(record.ID, form)
                 End If
                 If InlineStyleListing = False Then
