@@ -96,6 +96,8 @@ Public Class FamilyScreenTests
         Assert.Contains("action=""/Reports/MELRATIA9600Report/DisplayReport_EssentialWorker""", Site.GetPage(ChildProviderData.ActionAddress(page, "EssentialWorkerApplication")))
         Dim projection = ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/FamilyFee/" & id), "FamilyFeeProjectionResult")
         Assert.Contains("Fee projection of family " & id & " from 1/1/2027 to 12/31/2027", Site.GetPage(projection & "?FamilyID=" & id & "&CalledByNOA=0&EffectiveDate=01/15/2027"))
+        ' A month of fewer than 31 days: the window still runs to the last day of the twelfth month.
+        Assert.Contains("Fee projection of family " & id & " from 4/1/2027 to 3/31/2028", Site.GetPage(projection & "?FamilyID=" & id & "&CalledByNOA=0&EffectiveDate=04/15/2027"))
         Assert.Contains("""isValid"":true", Site.GetPage(ChildProviderData.ActionAddress(Site.GetPage("/CaseManagement/Family/CaseInformation/" & id), "ValidateCreateComplianceTaskOnCertDateChange")))
     End Sub
 

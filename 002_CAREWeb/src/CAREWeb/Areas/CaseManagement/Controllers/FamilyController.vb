@@ -992,10 +992,10 @@ Public Class FamilyController
 
         ' EffectiveDate must have a value, or .Value throws. The window is twelve calendar months
         ' from the first of the effective month. An effective date anywhere in March gives the 1st
-        ' of March to the last day of the following February. AddMonths clamps the 31st to the
-        ' 28th or 29th.
+        ' of March to the last day of the following February, and one in April the 1st of April to
+        ' the 31st of the following March.
         Dim calendarStartDate As Date = New DateTime(EffectiveDate.Value.Year, EffectiveDate.Value.Month, 1)
-        Dim calendarStopDate As Date = calendarStartDate.AddMonths(1).AddDays(-1).AddMonths(11)
+        Dim calendarStopDate As Date = calendarStartDate.AddMonths(12).AddDays(-1)
 
         Dim projectedFees As List(Of FamilyFeeProjectionResult) = CAREDataRepository.FamilyFeeProjectionResultRepository.ListByDateRange(FamilyID, calendarStartDate, calendarStopDate)
 
