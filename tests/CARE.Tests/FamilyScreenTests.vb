@@ -1003,6 +1003,21 @@ Public Class FamilyScreenTests
         Assert.Equal("Cody 2021-05-06 True", Sql("SELECT concat_ws(' ', ""FirstName"", ""BirthDate""::date, initcap(""FosterChild""::text)) FROM ""tblChild"" WHERE ""FamilyID"" = " & id))
     End Sub
 
+    ''' <summary>The imports read a file whose last line has no newline as it stands: the E-List's last eligibility line
+    ''' and the CARE records' last provider line are saved by their codes and name, with nothing added to them.</summary>
+    <Fact>
+    Public Sub ImportsReadALastLineWithoutItsNewline()
+        Dim code = TestData.UniqueText().Substring(0, 8), lastName = "EN" & TestData.UniqueText()
+        Sql("INSERT INTO ""tlkpEligibility"" (""Eligibility"", ""EligibilityCode"") VALUES ('Last line eligibility', '" & code & "');
+             INSERT INTO ""tlkpProviderType"" (""ProviderType"", ""ProviderTypeCode"", ""ProviderTypeExempt"") VALUES ('Last line type', '" & code & "', false)")
+        Dim family = {"F", "1", "1 Main St", "Ella", lastName, "", "02/03/1990"}.Concat(Enumerable.Repeat("", 18)).Concat({"False", "False", "True", "", "True", "", "False", "", "", "CASE1"}).Concat(Enumerable.Repeat("", 11))
+        PostFile("/CaseManagement/UpdateImportEListRecord", "FileLocation", String.Join(vbTab, family) & vbCrLf & "E" & vbTab & "1" & vbTab & code, "DivisionID", "1")
+        Assert.Equal("Last line eligibility", Sql("SELECT ""Eligibility"" FROM ""tlnkFamilyEligibility"" JOIN ""tlkpEligibility"" USING (""EligibilityID"") JOIN ""tblFamily"" USING (""FamilyID"") WHERE ""PrimaryLastName"" = '" & lastName & "'"))
+        Dim source = CInt(Sql("SELECT 100000000 + (random() * 1e9)::int"))
+        PostFile("/CaseManagement/UpdateImportCARERecords", "FileLocation", "HP1," & source & "," & code & ",Imported " & code, "Export", "false")
+        Assert.Equal("Imported " & code, Sql("SELECT ""ProviderName"" FROM ""tblProvider"" WHERE ""DataTransferID"" = " & source))
+    End Sub
+
     ''' <summary>The CARE records import: a provider (HP1, its type by code) and a schedule for a child of this system
     ''' (HS1, the provider by its source ID) make the provider, its source ID kept, and the child's schedule with its line
     ''' and days of care.</summary>

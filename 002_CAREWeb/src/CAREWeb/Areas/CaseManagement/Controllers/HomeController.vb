@@ -1025,7 +1025,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
             Dim FamilyNoteRepository As ChildRepository = CAREDataRepository.ChildRepository(0)
 
             Dim Files As HttpPostedFileBase = Request.Files("FileLocation")
-            Dim filesData(Files.ContentLength) As Byte
+            Dim filesData(Files.ContentLength - 1) As Byte
             Files.InputStream.Read(filesData, 0, Files.ContentLength)
             Dim memstr As New MemoryStream(filesData)
             Dim keep As Long = memstr.Position
@@ -1172,7 +1172,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers
 
             If Not CBool(form("Export")) Then 'Import MENU
                 Files = Request.Files("FileLocation")
-                ReDim filesData(Files.ContentLength)
+                ReDim filesData(Files.ContentLength - 1)
                 Files.InputStream.Read(filesData, 0, Files.ContentLength)
                 Dim memstr As New MemoryStream(filesData)
                 Dim keep As Long = memstr.Position
