@@ -858,6 +858,8 @@ Public Class FamilyScreenTests
             Assert.Contains("<form data-call method=""post"" action=""/CaseManagement/FamilyEmploymentScheduleDetail/detailDays?", line)
             Assert.Equal("Add 2Add 4", PageCalls.CallForm(Site, line, "FamilyEmploymentScheduleDetail/detailDays", "Mon", "true", "Wed", "true"))
         End If
+        ' A start time that is no time is refused with the line's message, and the line is kept as it was.
+        Assert.Contains("There was an error updating the family " & kind.ToLower() & ".", Site.Post("/CaseManagement/Family" & kind & "ScheduleDetail/Update?" & schedule & "&" & lineKey, "Variable", "false", "StartTime", "nine", "StopTime", "14:00", "Hours", "6", "WeeklyHours", "30"))
         Dim shown = Site.Post(screen & "Update?Header=h&" & parentKey & "&" & schedule, "EffectiveDate", "02/01/2026", "WeeklyHours_Total", "12", "Memo", "second")
         Assert.Contains("<td>08:00</td><td>14:00</td><td>6.0000</td>", shown)
         Dim saved = "FROM ""tblFamily" & kind & "ScheduleDetail"" d JOIN ""tblFamily" & kind & "Schedule"" s USING (""Family" & kind & "ScheduleID"") WHERE s.""Family" & kind & "ID"" = " & parent

@@ -10,6 +10,7 @@
    Dim t = Function(v As Object) If(v Is Nothing, "", CDate(v).ToString("HH:mm"))
    Dim days = {"Sun", "Mon", "Tue", "Wed", "Thu", "Fri", "Sat"} %>
 <% Html.RenderPartial("_ValidationErrors") %>
+<%= Html.ValidationSummary() %>
 <% If action = "WeekDaysPopup" Then %>
 <p>Weekly hours: <%= Html.Encode(ViewData("WeeklyHours")) %></p>
 <p><% For Each dayName In days %><label><%= Html.CheckBox(dayName, CBool(ViewData(dayName))) %> <%= dayName %></label> <% Next %></p>

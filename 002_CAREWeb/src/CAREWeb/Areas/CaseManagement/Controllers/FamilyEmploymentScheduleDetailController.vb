@@ -125,8 +125,8 @@ Public Class FamilyEmploymentScheduleDetailController
 
         Dim erec = _FamilyEmploymentRepository.FindScheduleDetail(FamilyEmploymentScheduleDetailID)
 
-        Dim StartTime = IIf(FamilyScheduleDetailData("StartTime") = "", "", Date.Parse("1900-01-01 " & FamilyScheduleDetailData("StartTime")))
-        Dim StopTIme = IIf(FamilyScheduleDetailData("StopTime") = "", "", Date.Parse("1900-01-01 " & FamilyScheduleDetailData("StopTime")))
+        Dim StartTime = If(FamilyScheduleDetailData("StartTime") = "" OrElse Not IsDate("1900-01-01 " & FamilyScheduleDetailData("StartTime")), "", Date.Parse("1900-01-01 " & FamilyScheduleDetailData("StartTime")))
+        Dim StopTIme = If(FamilyScheduleDetailData("StopTime") = "" OrElse Not IsDate("1900-01-01 " & FamilyScheduleDetailData("StopTime")), "", Date.Parse("1900-01-01 " & FamilyScheduleDetailData("StopTime")))
 
         If TryUpdateModel(erec, FamilyScheduleDetailData.ToValueProvider()) Then
             Try

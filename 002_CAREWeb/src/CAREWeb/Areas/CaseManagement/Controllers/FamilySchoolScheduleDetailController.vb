@@ -117,8 +117,8 @@ Public Class FamilySchoolScheduleDetailController
 
         Dim lFamilySchoolScheduleDetail As FamilySchoolScheduleDetailTemp
         lFamilySchoolScheduleDetail = _FamilySchoolRepository.FindScheduleDetail(FamilySchoolScheduleDetailID)
-        Dim newStartTime = IIf(FamilyScheduleDetailData("StartTime") = "", "", Date.Parse("1900-01-01 " + FamilyScheduleDetailData("StartTime")))
-        Dim newStopTime = IIf(FamilyScheduleDetailData("StopTime") = "", "", Date.Parse("1900-01-01 " + FamilyScheduleDetailData("StopTime")))
+        Dim newStartTime = If(FamilyScheduleDetailData("StartTime") = "" OrElse Not IsDate("1900-01-01 " + FamilyScheduleDetailData("StartTime")), "", Date.Parse("1900-01-01 " + FamilyScheduleDetailData("StartTime")))
+        Dim newStopTime = If(FamilyScheduleDetailData("StopTime") = "" OrElse Not IsDate("1900-01-01 " + FamilyScheduleDetailData("StopTime")), "", Date.Parse("1900-01-01 " + FamilyScheduleDetailData("StopTime")))
 
         If TryUpdateModel(lFamilySchoolScheduleDetail, FamilyScheduleDetailData.ToValueProvider) Then
             Try
