@@ -69,6 +69,20 @@ Public Class ChildProviderScreenTests
         Next
     End Sub
 
+    ''' <summary>The log notes a search finds are paged with the search: its second page holds the rest of what it found, not
+    ''' the provider's other notes.</summary>
+    <Fact>
+    Public Sub LogNotesSearchKeepsItsTermsOnItsNextPage()
+        Dim providerID = ChildProviderData.NewProvider(Site, "Provider " & TestData.UniqueText())
+        For Each note In {"01/01/2027|visited the site"}.Concat(Enumerable.Range(1, 21).Select(Function(i) "02/" & i.ToString("00") & "/2027|called about fees " & i))
+            Site.Post("/CaseManagement/ProviderLogNotes/Create?parentId=" & providerID, "ProviderID", providerID.ToString(), "LogDate", note.Split("|"c)(0), "LogNotes", note.Split("|"c)(1), "Viewed", "false")
+        Next
+        Dim found = Site.GetPage("/CaseManagement/ProviderLogNotes/ListContentBySearchQuery?parentId=" & providerID & "&query=" & Uri.EscapeDataString("fees,,"))
+        Dim nextPage = PageCalls.CallForm(Site, found, "ListContentPage", "Page", "2")
+        Assert.Contains("called about fees 1<", nextPage)
+        Assert.DoesNotContain("visited the site", nextPage)
+    End Sub
+
     ''' <summary>A child is deleted with its race, absence and leave of absence.</summary>
     <Fact>
     Public Sub ChildIsDeletedWithItsRaceAbsenceAndLOA()

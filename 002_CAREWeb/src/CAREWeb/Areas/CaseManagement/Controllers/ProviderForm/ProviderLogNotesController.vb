@@ -133,7 +133,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 Dim modelItems = ProviderLogNotesRepository.ListByQuery(parentId, query)
                 If modelItems IsNot Nothing Then recordCount = modelItems.Count
                 'Return the view with the model created based on the query parameters
-                Dim model = New PaginatedList(Of ProviderLog)(modelItems.AsQueryable, "ProviderLogNotesSummary", 1, pageSize, 9, "ProviderLogNotes", "ListContentPage", New With {.Page = -1, .parentID = parentId}, True, recordCount)
+                Dim model = New PaginatedList(Of ProviderLog)(modelItems.AsQueryable, "ProviderLogNotesSummary", 1, pageSize, 9, "ProviderLogNotes", "ListContentPage", New With {.Page = -1, .parentID = parentId, .query = query}, True, recordCount)
                 Return View("ListContent", model)
             Catch ex As ModelValidationException
                 ProcessValidationErrors(ex, PrimaryRepository)
@@ -143,7 +143,7 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
                 Return View("ListContent", New List(Of ProviderLog))
             End Try
         End Function
-        Function ListContentPage(ByVal Page As Integer?, ByVal parentId As Integer) As ActionResult
+        Function ListContentPage(ByVal Page As Integer?, ByVal parentId As Integer, Optional ByVal query As String = Nothing) As ActionResult
             If ProviderRepository Is Nothing Then
                 ProviderRepository = CAREDataRepository.ProviderRepository(0)
             End If
@@ -151,10 +151,10 @@ Namespace CAREWeb.Areas.CaseManagement.Controllers.ProviderForm
 
             Dim start As Integer? = Page * 10
             Dim recordCount As New Integer?(0)
-            ' Lists every note of the provider, with no search filter.
-            Dim modelItems = ProviderLogNotesRepository.List(parentId)
+            ' Lists the notes of the provider that the search query finds, as the search's first page does.
+            Dim modelItems = ProviderLogNotesRepository.ListByQuery(parentId, query)
             If modelItems IsNot Nothing Then recordCount = modelItems.Count
-            Dim model = New PaginatedList(Of ProviderLog)(modelItems.AsQueryable, "ProviderLogNotesSummary", Page, pageSize, 9, "ProviderLogNotes", "ListContentPage", New With {.Page = -1, .parentID = parentId}, True, recordCount)
+            Dim model = New PaginatedList(Of ProviderLog)(modelItems.AsQueryable, "ProviderLogNotesSummary", Page, pageSize, 9, "ProviderLogNotes", "ListContentPage", New With {.Page = -1, .parentID = parentId, .query = query}, True, recordCount)
 
             Return View("ListContent", model)
         End Function
